@@ -1,0 +1,6 @@
+''' <summary>
+''' Has no members, so an instance carries no data.
+''' </summary>
+Public Class ConfiguracionConsignaciones_BE
+
+End Class

@@ -1,0 +1,389 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class BloqueoAlmacenesEdit
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
+        Me.Bar3 = New DevExpress.XtraBars.Bar()
+        Me.BarLargeButtonItem1 = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnGuardar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.Bar1 = New DevExpress.XtraBars.Bar()
+        Me.BarStaticItem1 = New DevExpress.XtraBars.BarStaticItem()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController(Me.components)
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
+        Me.deFechaInicio = New DevExpress.XtraEditors.DateEdit()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.chkManoObra = New DevExpress.XtraEditors.CheckEdit()
+        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.MemoEdit1 = New DevExpress.XtraEditors.MemoEdit()
+        Me.TextEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.txtAbreviado = New DevExpress.XtraEditors.TextEdit()
+        Me.chkActivo = New DevExpress.XtraEditors.CheckEdit()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.txtDescripción = New DevExpress.XtraEditors.TextEdit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaInicio.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaInicio.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkManoObra.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MemoEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAbreviado.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkActivo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtDescripción.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'BarManager1
+        '
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar3, Me.Bar1})
+        Me.BarManager1.Controller = Me.BarAndDockingController1
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+        Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnGuardar, Me.btnSalir, Me.BarStaticItem1, Me.BarLargeButtonItem1})
+        Me.BarManager1.MainMenu = Me.Bar1
+        Me.BarManager1.MaxItemId = 6
+        Me.BarManager1.StatusBar = Me.Bar3
+        '
+        'Bar3
+        '
+        Me.Bar3.Appearance.Font = New System.Drawing.Font("Tahoma", 9.25!)
+        Me.Bar3.Appearance.Options.UseFont = True
+        Me.Bar3.BarName = "Status bar"
+        Me.Bar3.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.Bar3.DockCol = 0
+        Me.Bar3.DockRow = 0
+        Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.BarLargeButtonItem1, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnGuardar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir)})
+        Me.Bar3.OptionsBar.AllowQuickCustomization = False
+        Me.Bar3.OptionsBar.DisableClose = True
+        Me.Bar3.OptionsBar.DisableCustomization = True
+        Me.Bar3.OptionsBar.DrawDragBorder = False
+        Me.Bar3.OptionsBar.UseWholeRow = True
+        Me.Bar3.Text = "Status bar"
+        '
+        'BarLargeButtonItem1
+        '
+        Me.BarLargeButtonItem1.Caption = "Agregar"
+        Me.BarLargeButtonItem1.Id = 5
+        Me.BarLargeButtonItem1.Name = "BarLargeButtonItem1"
+        '
+        'btnGuardar
+        '
+        Me.btnGuardar.Caption = "Guardar"
+        Me.btnGuardar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnGuardar.Id = 2
+        Me.btnGuardar.LargeGlyph = My.Resources.Resources.accept1
+        Me.btnGuardar.Name = "btnGuardar"
+        '
+        'btnSalir
+        '
+        Me.btnSalir.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.btnSalir.Caption = "Salir"
+        Me.btnSalir.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnSalir.Id = 3
+        Me.btnSalir.LargeGlyph = My.Resources.Resources._next
+        Me.btnSalir.Name = "btnSalir"
+        '
+        'Bar1
+        '
+        Me.Bar1.BarName = "Custom 3"
+        Me.Bar1.DockCol = 0
+        Me.Bar1.DockRow = 0
+        Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(DevExpress.XtraBars.BarLinkUserDefines.PaintStyle, Me.BarStaticItem1, DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph)})
+        Me.Bar1.OptionsBar.AllowQuickCustomization = False
+        Me.Bar1.OptionsBar.DrawDragBorder = False
+        Me.Bar1.OptionsBar.RotateWhenVertical = False
+        Me.Bar1.Text = "Custom 3"
+        '
+        'BarStaticItem1
+        '
+        Me.BarStaticItem1.Appearance.Font = New System.Drawing.Font("Tahoma", 14.0!)
+        Me.BarStaticItem1.Appearance.Options.UseFont = True
+        Me.BarStaticItem1.Caption = "BarStaticItem1"
+        Me.BarStaticItem1.Glyph = My.Resources.Resources.green_button
+        Me.BarStaticItem1.Id = 4
+        Me.BarStaticItem1.Name = "BarStaticItem1"
+        Me.BarStaticItem1.TextAlignment = System.Drawing.StringAlignment.Near
+        '
+        'BarAndDockingController1
+        '
+        Me.BarAndDockingController1.LookAndFeel.SkinName = "Black"
+        Me.BarAndDockingController1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.BarAndDockingController1.PropertiesBar.AllowLinkLighting = False
+        '
+        'barDockControlTop
+        '
+        Me.barDockControlTop.CausesValidation = False
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlTop.Size = New System.Drawing.Size(598, 28)
+        '
+        'barDockControlBottom
+        '
+        Me.barDockControlBottom.CausesValidation = False
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 308)
+        Me.barDockControlBottom.Size = New System.Drawing.Size(598, 33)
+        '
+        'barDockControlLeft
+        '
+        Me.barDockControlLeft.CausesValidation = False
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Location = New System.Drawing.Point(0, 28)
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 280)
+        '
+        'barDockControlRight
+        '
+        Me.barDockControlRight.CausesValidation = False
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Location = New System.Drawing.Point(598, 28)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 280)
+        '
+        'deFechaInicio
+        '
+        Me.deFechaInicio.EditValue = Nothing
+        Me.deFechaInicio.EnterMoveNextControl = True
+        Me.deFechaInicio.Location = New System.Drawing.Point(103, 115)
+        Me.deFechaInicio.Margin = New System.Windows.Forms.Padding(2)
+        Me.deFechaInicio.Name = "deFechaInicio"
+        Me.deFechaInicio.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.deFechaInicio.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.deFechaInicio.Properties.Appearance.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDown.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHeader.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHeader.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHeaderHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHeaderHighlight.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHighlight.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceFocused.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceFocused.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.deFechaInicio.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.deFechaInicio.Properties.LookAndFeel.SkinName = "Blue"
+        Me.deFechaInicio.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.deFechaInicio.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTimeAdvancingCaret
+        Me.deFechaInicio.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[True]
+        Me.deFechaInicio.Properties.VistaTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.deFechaInicio.Size = New System.Drawing.Size(90, 21)
+        Me.deFechaInicio.TabIndex = 47
+        '
+        'LabelControl5
+        '
+        Me.LabelControl5.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.LabelControl5.Location = New System.Drawing.Point(55, 142)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(43, 14)
+        Me.LabelControl5.TabIndex = 46
+        Me.LabelControl5.Text = "Padre  :"
+        '
+        'chkManoObra
+        '
+        Me.chkManoObra.EditValue = "N"
+        Me.chkManoObra.Location = New System.Drawing.Point(378, 280)
+        Me.chkManoObra.MenuManager = Me.BarManager1
+        Me.chkManoObra.Name = "chkManoObra"
+        Me.chkManoObra.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.chkManoObra.Properties.Appearance.Options.UseFont = True
+        Me.chkManoObra.Properties.Caption = "Mano de Obra"
+        Me.chkManoObra.Properties.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.chkManoObra.Properties.ValueChecked = "S"
+        Me.chkManoObra.Properties.ValueUnchecked = "N"
+        Me.chkManoObra.Size = New System.Drawing.Size(111, 22)
+        Me.chkManoObra.TabIndex = 45
+        '
+        'LabelControl6
+        '
+        Me.LabelControl6.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.LabelControl6.Location = New System.Drawing.Point(35, 166)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Size = New System.Drawing.Size(62, 14)
+        Me.LabelControl6.TabIndex = 44
+        Me.LabelControl6.Text = "Abreviado :"
+        '
+        'LabelControl4
+        '
+        Me.LabelControl4.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.LabelControl4.Location = New System.Drawing.Point(35, 118)
+        Me.LabelControl4.Name = "LabelControl4"
+        Me.LabelControl4.Size = New System.Drawing.Size(62, 14)
+        Me.LabelControl4.TabIndex = 43
+        Me.LabelControl4.Text = "Abreviado :"
+        '
+        'LabelControl3
+        '
+        Me.LabelControl3.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.LabelControl3.Location = New System.Drawing.Point(35, 89)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Size = New System.Drawing.Size(62, 14)
+        Me.LabelControl3.TabIndex = 42
+        Me.LabelControl3.Text = "Abreviado :"
+        '
+        'MemoEdit1
+        '
+        Me.MemoEdit1.Location = New System.Drawing.Point(103, 164)
+        Me.MemoEdit1.MenuManager = Me.BarManager1
+        Me.MemoEdit1.Name = "MemoEdit1"
+        Me.MemoEdit1.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.MemoEdit1.Size = New System.Drawing.Size(403, 96)
+        Me.MemoEdit1.TabIndex = 41
+        '
+        'TextEdit1
+        '
+        Me.TextEdit1.Location = New System.Drawing.Point(103, 86)
+        Me.TextEdit1.MenuManager = Me.BarManager1
+        Me.TextEdit1.Name = "TextEdit1"
+        Me.TextEdit1.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.TextEdit1.Size = New System.Drawing.Size(191, 20)
+        Me.TextEdit1.TabIndex = 40
+        '
+        'LabelControl2
+        '
+        Me.LabelControl2.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.LabelControl2.Location = New System.Drawing.Point(35, 63)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.Size = New System.Drawing.Size(62, 14)
+        Me.LabelControl2.TabIndex = 39
+        Me.LabelControl2.Text = "Abreviado :"
+        '
+        'txtAbreviado
+        '
+        Me.txtAbreviado.Location = New System.Drawing.Point(103, 60)
+        Me.txtAbreviado.MenuManager = Me.BarManager1
+        Me.txtAbreviado.Name = "txtAbreviado"
+        Me.txtAbreviado.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtAbreviado.Size = New System.Drawing.Size(191, 20)
+        Me.txtAbreviado.TabIndex = 38
+        '
+        'chkActivo
+        '
+        Me.chkActivo.EditValue = CType(2, Short)
+        Me.chkActivo.Location = New System.Drawing.Point(495, 280)
+        Me.chkActivo.MenuManager = Me.BarManager1
+        Me.chkActivo.Name = "chkActivo"
+        Me.chkActivo.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.chkActivo.Properties.Appearance.Options.UseFont = True
+        Me.chkActivo.Properties.Caption = "Activo"
+        Me.chkActivo.Properties.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.chkActivo.Properties.ValueChecked = 1
+        Me.chkActivo.Properties.ValueUnchecked = CType(2, Short)
+        Me.chkActivo.Size = New System.Drawing.Size(75, 22)
+        Me.chkActivo.TabIndex = 37
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.LabelControl1.Location = New System.Drawing.Point(27, 36)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(69, 14)
+        Me.LabelControl1.TabIndex = 36
+        Me.LabelControl1.Text = "Descripción :"
+        '
+        'txtDescripción
+        '
+        Me.txtDescripción.Location = New System.Drawing.Point(103, 34)
+        Me.txtDescripción.MenuManager = Me.BarManager1
+        Me.txtDescripción.Name = "txtDescripción"
+        Me.txtDescripción.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtDescripción.Size = New System.Drawing.Size(403, 20)
+        Me.txtDescripción.TabIndex = 35
+        '
+        'plantilla_edit
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(598, 341)
+        Me.Controls.Add(Me.deFechaInicio)
+        Me.Controls.Add(Me.LabelControl5)
+        Me.Controls.Add(Me.chkManoObra)
+        Me.Controls.Add(Me.LabelControl6)
+        Me.Controls.Add(Me.LabelControl4)
+        Me.Controls.Add(Me.LabelControl3)
+        Me.Controls.Add(Me.MemoEdit1)
+        Me.Controls.Add(Me.TextEdit1)
+        Me.Controls.Add(Me.LabelControl2)
+        Me.Controls.Add(Me.txtAbreviado)
+        Me.Controls.Add(Me.chkActivo)
+        Me.Controls.Add(Me.LabelControl1)
+        Me.Controls.Add(Me.txtDescripción)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "plantilla_edit"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaInicio.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaInicio.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkManoObra.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MemoEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAbreviado.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkActivo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtDescripción.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents btnGuardar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnSalir As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BarAndDockingController1 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarLargeButtonItem1 As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents deFechaInicio As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkManoObra As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents MemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtAbreviado As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents chkActivo As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDescripción As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,415 @@
+Partial Class ControlActivos
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'NOTA: el Diseñador de Windows Forms requiere el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart4()
+        GridColumn10.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn10.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn10.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn10.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn10.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn10.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn10.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn10.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn10.Caption = "iddistribucion"
+        GridColumn10.FieldName = "iddistribucion"
+        GridColumn10.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        GridColumn10.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.None
+        GridColumn10.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.[Default]
+        GridColumn10.ImageAlignment = System.Drawing.StringAlignment.Near
+        GridColumn10.Name = "GridColumn10"
+        GridColumn10.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn10.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn10.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn10.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        GridColumn10.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        GridColumn10.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn10.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn10.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        GridColumn10.SortMode = DevExpress.XtraGrid.ColumnSortMode.[Default]
+        GridColumn10.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        GridColumn10.Width = 62
+        GridColumn13.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn13.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn13.AppearanceCell.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn13.AppearanceCell.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn13.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn13.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn13.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn13.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn13.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn13.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn13.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn13.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn13.Caption = "Documento"
+        GridColumn13.FieldName = "documento"
+        GridColumn13.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        GridColumn13.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.Left
+        GridColumn13.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.[Default]
+        GridColumn13.ImageAlignment = System.Drawing.StringAlignment.Near
+        GridColumn13.Name = "GridColumn13"
+        GridColumn13.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn13.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn13.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn13.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        GridColumn13.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        GridColumn13.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn13.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn13.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        GridColumn13.SortMode = DevExpress.XtraGrid.ColumnSortMode.[Default]
+        GridColumn13.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        GridColumn13.Visible = True
+        GridColumn13.VisibleIndex = 0
+        GridColumn13.Width = 77
+        GridColumn5.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn5.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn5.AppearanceCell.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn5.AppearanceCell.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn5.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn5.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn5.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn5.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn5.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn5.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn5.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn5.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn5.Caption = "Fecha"
+        GridColumn5.DisplayFormat.FormatString = "d"
+        GridColumn5.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        GridColumn5.FieldName = "fecha_emision"
+        GridColumn5.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        GridColumn5.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.Left
+        GridColumn5.GroupFormat.FormatString = "d"
+        GridColumn5.GroupFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        GridColumn5.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.[Default]
+        GridColumn5.ImageAlignment = System.Drawing.StringAlignment.Near
+        GridColumn5.Name = "GridColumn5"
+        GridColumn5.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn5.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn5.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn5.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        GridColumn5.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        GridColumn5.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn5.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn5.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        GridColumn5.SortMode = DevExpress.XtraGrid.ColumnSortMode.[Default]
+        GridColumn5.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        GridColumn5.Visible = True
+        GridColumn5.VisibleIndex = 1
+        GridColumn5.Width = 45
+        GridColumn4.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn4.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn4.AppearanceCell.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn4.AppearanceCell.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn4.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn4.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn4.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn4.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn4.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn4.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn4.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn4.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn4.Caption = "Razon Social / Nombre"
+        GridColumn4.FieldName = "persona"
+        GridColumn4.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        GridColumn4.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.None
+        GridColumn4.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.[Default]
+        GridColumn4.ImageAlignment = System.Drawing.StringAlignment.Near
+        GridColumn4.Name = "GridColumn4"
+        GridColumn4.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn4.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn4.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn4.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        GridColumn4.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        GridColumn4.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn4.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn4.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        GridColumn4.SortMode = DevExpress.XtraGrid.ColumnSortMode.[Default]
+        GridColumn4.SummaryItem.DisplayFormat = "Total de registros: {0: #,#0}"
+        GridColumn4.SummaryItem.FieldName = "idkardex"
+        GridColumn4.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Count
+        GridColumn4.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        GridColumn4.Visible = True
+        GridColumn4.VisibleIndex = 2
+        GridColumn4.Width = 139
+        GridColumn12.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn12.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn12.AppearanceCell.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn12.AppearanceCell.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn12.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn12.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn12.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn12.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn12.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn12.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn12.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn12.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn12.Caption = "Estado"
+        GridColumn12.FieldName = "estado"
+        GridColumn12.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        GridColumn12.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.None
+        GridColumn12.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.[Default]
+        GridColumn12.ImageAlignment = System.Drawing.StringAlignment.Near
+        GridColumn12.Name = "GridColumn12"
+        GridColumn12.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn12.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn12.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn12.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        GridColumn12.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        GridColumn12.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn12.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn12.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        GridColumn12.SortMode = DevExpress.XtraGrid.ColumnSortMode.[Default]
+        GridColumn12.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        GridColumn12.Visible = True
+        GridColumn12.VisibleIndex = 4
+        GridColumn12.Width = 50
+        GridColumn1.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn1.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn1.AppearanceCell.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn1.AppearanceCell.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn1.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn1.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn1.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn1.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn1.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn1.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn1.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn1.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn1.Caption = "idauditoria"
+        GridColumn1.FieldName = "idauditoria"
+        GridColumn1.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        GridColumn1.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.None
+        GridColumn1.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.[Default]
+        GridColumn1.ImageAlignment = System.Drawing.StringAlignment.Near
+        GridColumn1.Name = "GridColumn1"
+        GridColumn1.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn1.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn1.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn1.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        GridColumn1.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        GridColumn1.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn1.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn1.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        GridColumn1.SortMode = DevExpress.XtraGrid.ColumnSortMode.[Default]
+        GridColumn1.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        GridColumn1.Width = 73
+        GridColumn2.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn2.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn2.AppearanceCell.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn2.AppearanceCell.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn2.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn2.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn2.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn2.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn2.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn2.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn2.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn2.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn2.Caption = "Vendedor"
+        GridColumn2.FieldName = "vendedor"
+        GridColumn2.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        GridColumn2.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.None
+        GridColumn2.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.[Default]
+        GridColumn2.ImageAlignment = System.Drawing.StringAlignment.Near
+        GridColumn2.Name = "GridColumn2"
+        GridColumn2.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn2.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn2.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn2.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        GridColumn2.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        GridColumn2.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn2.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn2.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        GridColumn2.SortMode = DevExpress.XtraGrid.ColumnSortMode.[Default]
+        GridColumn2.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        GridColumn2.Visible = True
+        GridColumn2.VisibleIndex = 3
+        GridColumn3.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn3.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn3.AppearanceCell.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn3.AppearanceCell.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn3.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn3.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn3.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn3.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn3.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn3.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn3.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn3.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn3.Caption = "flag_cerrado"
+        GridColumn3.FieldName = "flag_cerrado"
+        GridColumn3.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        GridColumn3.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.None
+        GridColumn3.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.[Default]
+        GridColumn3.ImageAlignment = System.Drawing.StringAlignment.Near
+        GridColumn3.Name = "GridColumn3"
+        GridColumn3.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn3.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn3.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn3.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        GridColumn3.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        GridColumn3.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn3.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn3.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        GridColumn3.SortMode = DevExpress.XtraGrid.ColumnSortMode.[Default]
+        GridColumn3.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        GridColumn6.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn6.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn6.AppearanceCell.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn6.AppearanceCell.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn6.AppearanceCell.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn6.AppearanceCell.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn6.AppearanceHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridColumn6.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        GridColumn6.AppearanceHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        GridColumn6.AppearanceHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        GridColumn6.AppearanceHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        GridColumn6.AppearanceHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        GridColumn6.Caption = "Cerrado"
+        GridColumn6.ColumnEdit = Me.chkCerrado
+        GridColumn6.FieldName = "flag_cerrado"
+        GridColumn6.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.Value
+        GridColumn6.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.None
+        GridColumn6.GroupInterval = DevExpress.XtraGrid.ColumnGroupInterval.[Default]
+        GridColumn6.ImageAlignment = System.Drawing.StringAlignment.Near
+        GridColumn6.Name = "GridColumn6"
+        GridColumn6.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn6.OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn6.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn6.OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Default
+        GridColumn6.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.Default
+        GridColumn6.OptionsFilter.ImmediateUpdatePopupDateFilterOnCheck = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn6.OptionsFilter.ImmediateUpdatePopupDateFilterOnDateChange = DevExpress.Utils.DefaultBoolean.[Default]
+        GridColumn6.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
+        GridColumn6.SortMode = DevExpress.XtraGrid.ColumnSortMode.[Default]
+        GridColumn6.UnboundType = DevExpress.Data.UnboundColumnType.Bound
+        GridColumn6.Visible = True
+        GridColumn6.VisibleIndex = 5
+        Me.chkCerrado.AccessibleRole = System.Windows.Forms.AccessibleRole.None
+        Me.chkCerrado.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.chkCerrado.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        Me.chkCerrado.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        Me.chkCerrado.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        Me.chkCerrado.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        Me.chkCerrado.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        Me.chkCerrado.AppearanceDisabled.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.chkCerrado.AppearanceDisabled.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        Me.chkCerrado.AppearanceDisabled.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        Me.chkCerrado.AppearanceDisabled.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        Me.chkCerrado.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        Me.chkCerrado.AppearanceDisabled.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        Me.chkCerrado.AppearanceFocused.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.chkCerrado.AppearanceFocused.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        Me.chkCerrado.AppearanceFocused.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        Me.chkCerrado.AppearanceFocused.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        Me.chkCerrado.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        Me.chkCerrado.AppearanceFocused.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        Me.chkCerrado.AppearanceReadOnly.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.chkCerrado.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        Me.chkCerrado.AppearanceReadOnly.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        Me.chkCerrado.AppearanceReadOnly.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        Me.chkCerrado.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        Me.chkCerrado.AppearanceReadOnly.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        Me.chkCerrado.AutoHeight = False
+        Me.chkCerrado.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.chkCerrado.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.chkCerrado.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.[Default]
+        Me.chkCerrado.ExportMode = DevExpress.XtraEditors.Repository.ExportMode.[Default]
+        Me.chkCerrado.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.chkCerrado.Name = "chkCerrado"
+        Me.chkCerrado.NullStyle = DevExpress.XtraEditors.Controls.StyleIndeterminate.Inactive
+        Me.chkCerrado.ValueChecked = "S"
+        Me.chkCerrado.ValueGrayed = "N"
+        Me.chkCerrado.ValueUnchecked = "N"
+        Me.check.AccessibleRole = System.Windows.Forms.AccessibleRole.Default
+        Me.check.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.check.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        Me.check.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        Me.check.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        Me.check.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        Me.check.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        Me.check.AppearanceDisabled.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.check.AppearanceDisabled.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        Me.check.AppearanceDisabled.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        Me.check.AppearanceDisabled.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        Me.check.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        Me.check.AppearanceDisabled.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        Me.check.AppearanceFocused.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.check.AppearanceFocused.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        Me.check.AppearanceFocused.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        Me.check.AppearanceFocused.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        Me.check.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        Me.check.AppearanceFocused.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        Me.check.AppearanceReadOnly.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.check.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        Me.check.AppearanceReadOnly.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        Me.check.AppearanceReadOnly.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        Me.check.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        Me.check.AppearanceReadOnly.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        Me.check.AutoHeight = False
+        Me.check.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.check.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.check.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.[Default]
+        Me.check.ExportMode = DevExpress.XtraEditors.Repository.ExportMode.[Default]
+        Me.check.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.check.Name = "check"
+        Me.check.NullStyle = DevExpress.XtraEditors.Controls.StyleIndeterminate.Unchecked
+        Me.check.ValueChecked = "S"
+        Me.check.ValueUnchecked = "N"
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("Empty", 255)
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("FocusedRow", 20)
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("SelectedRow", 20)
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("Row", 255)
+        Me.XtraGridBlending1.GridControl = Me.GridControl2
+        Me.Appearance.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        Me.Appearance.Options.UseFont = True
+        Me.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.[Default]
+        Me.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.[Default]
+        Me.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.[Default]
+        Me.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.[Default]
+        Me.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.[Default]
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 18.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.cmdSalir
+        Me.ClientSize = New System.Drawing.Size(910, 590)
+        Me.Controls.Add(Me.GridControl2)
+        Me.Controls.Add(Me.cmdSalir)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.LookAndFeel.SkinName = "Blue"
+        Me.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        Me.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.Name = "ControlActivos"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Control de Activos"
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMarqueeProgressBar2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemCheckEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMarqueeProgressBar1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        Me.GroupControl1.PerformLayout()
+        CType(Me.deFechaFin.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaFin.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaInicio.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaInicio.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkCerrado, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.check, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,764 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ControlMuestrasEdit
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ControlMuestrasEdit))
+        Me.hiloDatos = New System.ComponentModel.BackgroundWorker()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
+        Me.Bar3 = New DevExpress.XtraBars.Bar()
+        Me.btnNuevo = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnEditar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnAnular = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnEliminar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnActualizar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnAuditoria = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.beProgreso = New DevExpress.XtraBars.BarEditItem()
+        Me.RepositoryItemMarqueeProgressBar1 = New DevExpress.XtraEditors.Repository.RepositoryItemMarqueeProgressBar()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController(Me.components)
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
+        Me.chkEstado = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.chkFlag = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.gvPrincipal = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridColumn16 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn2 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn3 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn8 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn21 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn20 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn4 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn5 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn6 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn14 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn15 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn7 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn9 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn10 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn11 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn12 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn13 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn17 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn18 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn19 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn22 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.gcPrincipal = New DevExpress.XtraGrid.GridControl()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
+        Me.cbAlmacen = New DevExpress.XtraEditors.CheckedComboBoxEdit()
+        Me.Proveedor = New DevExpress.XtraEditors.LabelControl()
+        Me.busCliente = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.lblProgreso = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.deFechaFin = New DevExpress.XtraEditors.DateEdit()
+        Me.deFechaInicio = New DevExpress.XtraEditors.DateEdit()
+        Me.btnBuscar = New DevExpress.XtraEditors.SimpleButton()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemMarqueeProgressBar1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkEstado, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkFlag, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gvPrincipal, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gcPrincipal, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.cbAlmacen.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaFin.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaFin.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaInicio.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaInicio.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'BarManager1
+        '
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar3})
+        Me.BarManager1.Controller = Me.BarAndDockingController1
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+        Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnNuevo, Me.btnEditar, Me.btnAnular, Me.btnEliminar, Me.btnExportar, Me.btnActualizar, Me.btnAuditoria, Me.btnSalir, Me.beProgreso})
+        Me.BarManager1.MaxItemId = 9
+        Me.BarManager1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemMarqueeProgressBar1})
+        Me.BarManager1.StatusBar = Me.Bar3
+        '
+        'Bar3
+        '
+        Me.Bar3.BarAppearance.Normal.Font = New System.Drawing.Font("Tahoma", 9.25!)
+        Me.Bar3.BarAppearance.Normal.Options.UseFont = True
+        Me.Bar3.BarName = "Status bar"
+        Me.Bar3.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.Bar3.DockCol = 0
+        Me.Bar3.DockRow = 0
+        Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnNuevo), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEditar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAnular, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEliminar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExportar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnActualizar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAuditoria, True), New DevExpress.XtraBars.LinkPersistInfo(Me.beProgreso), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir)})
+        Me.Bar3.OptionsBar.AllowQuickCustomization = False
+        Me.Bar3.OptionsBar.DrawDragBorder = False
+        Me.Bar3.OptionsBar.UseWholeRow = True
+        Me.Bar3.Text = "Status bar"
+        '
+        'btnNuevo
+        '
+        Me.btnNuevo.Caption = "Nuevo [F1]"
+        Me.btnNuevo.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnNuevo.Id = 0
+        Me.btnNuevo.LargeGlyph = My.Resources.Resources.add3
+        Me.btnNuevo.Name = "btnNuevo"
+        Me.btnNuevo.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'btnEditar
+        '
+        Me.btnEditar.Caption = "Editar [F2]"
+        Me.btnEditar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnEditar.Id = 1
+        Me.btnEditar.LargeGlyph = My.Resources.Resources.edit
+        Me.btnEditar.Name = "btnEditar"
+        Me.btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'btnAnular
+        '
+        Me.btnAnular.Caption = "Anular [F3]"
+        Me.btnAnular.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnAnular.Id = 2
+        Me.btnAnular.LargeGlyph = My.Resources.Resources.block2
+        Me.btnAnular.Name = "btnAnular"
+        Me.btnAnular.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'btnEliminar
+        '
+        Me.btnEliminar.Caption = "Eliminar"
+        Me.btnEliminar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnEliminar.Id = 3
+        Me.btnEliminar.LargeGlyph = My.Resources.Resources.delete1
+        Me.btnEliminar.Name = "btnEliminar"
+        Me.btnEliminar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'btnExportar
+        '
+        Me.btnExportar.Caption = "Exportar [F4]"
+        Me.btnExportar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnExportar.Id = 4
+        Me.btnExportar.LargeGlyph = My.Resources.Resources.excel_24
+        Me.btnExportar.Name = "btnExportar"
+        '
+        'btnActualizar
+        '
+        Me.btnActualizar.Caption = "Actualizar [F5]"
+        Me.btnActualizar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnActualizar.Id = 5
+        Me.btnActualizar.LargeGlyph = My.Resources.Resources.refresh
+        Me.btnActualizar.Name = "btnActualizar"
+        '
+        'btnAuditoria
+        '
+        Me.btnAuditoria.Caption = "Auditoria"
+        Me.btnAuditoria.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnAuditoria.Id = 6
+        Me.btnAuditoria.LargeGlyph = My.Resources.Resources.database_lock
+        Me.btnAuditoria.Name = "btnAuditoria"
+        Me.btnAuditoria.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'beProgreso
+        '
+        Me.beProgreso.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.beProgreso.Edit = Me.RepositoryItemMarqueeProgressBar1
+        Me.beProgreso.Id = 8
+        Me.beProgreso.Name = "beProgreso"
+        Me.beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        Me.beProgreso.Width = 100
+        '
+        'RepositoryItemMarqueeProgressBar1
+        '
+        Me.RepositoryItemMarqueeProgressBar1.Name = "RepositoryItemMarqueeProgressBar1"
+        '
+        'btnSalir
+        '
+        Me.btnSalir.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.btnSalir.Caption = "Salir"
+        Me.btnSalir.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnSalir.Id = 7
+        Me.btnSalir.LargeGlyph = My.Resources.Resources._next
+        Me.btnSalir.Name = "btnSalir"
+        '
+        'BarAndDockingController1
+        '
+        Me.BarAndDockingController1.LookAndFeel.SkinName = "Blue"
+        Me.BarAndDockingController1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.BarAndDockingController1.PropertiesBar.AllowLinkLighting = False
+        Me.BarAndDockingController1.PropertiesBar.DefaultGlyphSize = New System.Drawing.Size(16, 16)
+        Me.BarAndDockingController1.PropertiesBar.DefaultLargeGlyphSize = New System.Drawing.Size(32, 32)
+        '
+        'barDockControlTop
+        '
+        Me.barDockControlTop.CausesValidation = False
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlTop.Size = New System.Drawing.Size(1140, 0)
+        '
+        'barDockControlBottom
+        '
+        Me.barDockControlBottom.CausesValidation = False
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 239)
+        Me.barDockControlBottom.Size = New System.Drawing.Size(1140, 34)
+        '
+        'barDockControlLeft
+        '
+        Me.barDockControlLeft.CausesValidation = False
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 239)
+        '
+        'barDockControlRight
+        '
+        Me.barDockControlRight.CausesValidation = False
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Location = New System.Drawing.Point(1140, 0)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 239)
+        '
+        'chkEstado
+        '
+        Me.chkEstado.AutoHeight = False
+        Me.chkEstado.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.chkEstado.Name = "chkEstado"
+        Me.chkEstado.ValueChecked = CType("01", Object)
+        Me.chkEstado.ValueUnchecked = CType("02", Object)
+        '
+        'chkFlag
+        '
+        Me.chkFlag.AutoHeight = False
+        Me.chkFlag.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.chkFlag.Name = "chkFlag"
+        Me.chkFlag.ValueChecked = CType("S", Object)
+        Me.chkFlag.ValueUnchecked = CType("N", Object)
+        '
+        'gvPrincipal
+        '
+        Me.gvPrincipal.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.gvPrincipal.Appearance.HeaderPanel.Options.UseFont = True
+        Me.gvPrincipal.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.gvPrincipal.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.gvPrincipal.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn16, Me.GridColumn1, Me.GridColumn2, Me.GridColumn3, Me.GridColumn8, Me.GridColumn21, Me.GridColumn20, Me.GridColumn4, Me.GridColumn5, Me.GridColumn6, Me.GridColumn14, Me.GridColumn15, Me.GridColumn7, Me.GridColumn9, Me.GridColumn10, Me.GridColumn11, Me.GridColumn12, Me.GridColumn13, Me.GridColumn17, Me.GridColumn18, Me.GridColumn19, Me.GridColumn22})
+        Me.gvPrincipal.GridControl = Me.gcPrincipal
+        Me.gvPrincipal.GroupFormat = "{2}  {1}"
+        Me.gvPrincipal.Name = "gvPrincipal"
+        Me.gvPrincipal.OptionsBehavior.AllowIncrementalSearch = True
+        Me.gvPrincipal.OptionsBehavior.Editable = False
+        Me.gvPrincipal.OptionsMenu.EnableColumnMenu = False
+        Me.gvPrincipal.OptionsMenu.EnableFooterMenu = False
+        Me.gvPrincipal.OptionsMenu.EnableGroupPanelMenu = False
+        Me.gvPrincipal.OptionsSelection.MultiSelect = True
+        Me.gvPrincipal.OptionsView.AutoCalcPreviewLineCount = True
+        Me.gvPrincipal.OptionsView.ColumnAutoWidth = False
+        Me.gvPrincipal.OptionsView.EnableAppearanceEvenRow = True
+        Me.gvPrincipal.OptionsView.HeaderFilterButtonShowMode = DevExpress.XtraEditors.Controls.FilterButtonShowMode.Button
+        Me.gvPrincipal.OptionsView.ShowAutoFilterRow = True
+        Me.gvPrincipal.OptionsView.ShowFilterPanelMode = DevExpress.XtraGrid.Views.Base.ShowFilterPanelMode.Never
+        Me.gvPrincipal.OptionsView.ShowFooter = True
+        Me.gvPrincipal.OptionsView.ShowGroupPanel = False
+        '
+        'GridColumn16
+        '
+        Me.GridColumn16.Caption = "ID"
+        Me.GridColumn16.FieldName = "ID"
+        Me.GridColumn16.Name = "GridColumn16"
+        '
+        'GridColumn1
+        '
+        Me.GridColumn1.Caption = "IDKARDEX"
+        Me.GridColumn1.FieldName = "IDKARDEX"
+        Me.GridColumn1.Name = "GridColumn1"
+        '
+        'GridColumn2
+        '
+        Me.GridColumn2.Caption = "IDTRANSACCION"
+        Me.GridColumn2.FieldName = "IDTRANSACCION"
+        Me.GridColumn2.Name = "GridColumn2"
+        '
+        'GridColumn3
+        '
+        Me.GridColumn3.Caption = "CODIGO_DOCUMENTO"
+        Me.GridColumn3.FieldName = "CODIGO_DOCUMENTO"
+        Me.GridColumn3.Name = "GridColumn3"
+        '
+        'GridColumn8
+        '
+        Me.GridColumn8.Caption = "Fecha"
+        Me.GridColumn8.FieldName = "FECHA"
+        Me.GridColumn8.Name = "GridColumn8"
+        Me.GridColumn8.Visible = True
+        Me.GridColumn8.VisibleIndex = 0
+        '
+        'GridColumn21
+        '
+        Me.GridColumn21.Caption = "Temporada"
+        Me.GridColumn21.FieldName = "TEMPORADA"
+        Me.GridColumn21.Name = "GridColumn21"
+        Me.GridColumn21.Visible = True
+        Me.GridColumn21.VisibleIndex = 1
+        '
+        'GridColumn20
+        '
+        Me.GridColumn20.Caption = "Marca"
+        Me.GridColumn20.FieldName = "MARCA"
+        Me.GridColumn20.Name = "GridColumn20"
+        Me.GridColumn20.Visible = True
+        Me.GridColumn20.VisibleIndex = 2
+        '
+        'GridColumn4
+        '
+        Me.GridColumn4.Caption = "Documento"
+        Me.GridColumn4.FieldName = "NRO_DOCUMENTO"
+        Me.GridColumn4.Name = "GridColumn4"
+        Me.GridColumn4.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "DOCUMENTO", "Total de registros: {0: #,#0}")})
+        Me.GridColumn4.Visible = True
+        Me.GridColumn4.VisibleIndex = 3
+        '
+        'GridColumn5
+        '
+        Me.GridColumn5.Caption = "IDALMACEN"
+        Me.GridColumn5.FieldName = "IDALMACEN"
+        Me.GridColumn5.Name = "GridColumn5"
+        '
+        'GridColumn6
+        '
+        Me.GridColumn6.Caption = "Almacén"
+        Me.GridColumn6.FieldName = "ALMACEN"
+        Me.GridColumn6.Name = "GridColumn6"
+        Me.GridColumn6.Visible = True
+        Me.GridColumn6.VisibleIndex = 4
+        '
+        'GridColumn14
+        '
+        Me.GridColumn14.Caption = "IDMOVIMIENTO"
+        Me.GridColumn14.FieldName = "IDMOVIMIENTO"
+        Me.GridColumn14.Name = "GridColumn14"
+        '
+        'GridColumn15
+        '
+        Me.GridColumn15.Caption = "Movimiento"
+        Me.GridColumn15.FieldName = "MOVIMIENTO_ALMACEN"
+        Me.GridColumn15.Name = "GridColumn15"
+        Me.GridColumn15.OptionsFilter.FilterPopupMode = DevExpress.XtraGrid.Columns.FilterPopupMode.CheckedList
+        Me.GridColumn15.Visible = True
+        Me.GridColumn15.VisibleIndex = 5
+        '
+        'GridColumn7
+        '
+        Me.GridColumn7.Caption = "SKU"
+        Me.GridColumn7.FieldName = "CODIGO_PRODUCTO"
+        Me.GridColumn7.Name = "GridColumn7"
+        Me.GridColumn7.Visible = True
+        Me.GridColumn7.VisibleIndex = 6
+        '
+        'GridColumn9
+        '
+        Me.GridColumn9.Caption = "Cant. Ingreso"
+        Me.GridColumn9.FieldName = "CANTIDAD_INGRESO"
+        Me.GridColumn9.Name = "GridColumn9"
+        Me.GridColumn9.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CANTIDAD_INGRESO", "Total ingresos: {0: #,#}")})
+        Me.GridColumn9.Visible = True
+        Me.GridColumn9.VisibleIndex = 7
+        '
+        'GridColumn10
+        '
+        Me.GridColumn10.Caption = "Cant. Salida"
+        Me.GridColumn10.FieldName = "CANTIDAD_SALIDA"
+        Me.GridColumn10.Name = "GridColumn10"
+        Me.GridColumn10.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "CANTIDAD_SALIDA", "Total salidas: {0: #,#}")})
+        Me.GridColumn10.Visible = True
+        Me.GridColumn10.VisibleIndex = 8
+        '
+        'GridColumn11
+        '
+        Me.GridColumn11.Caption = "Saldo"
+        Me.GridColumn11.FieldName = "SALDO"
+        Me.GridColumn11.Name = "GridColumn11"
+        Me.GridColumn11.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "COLUMNORDER", "Saldo: {0: #,#}")})
+        Me.GridColumn11.Visible = True
+        Me.GridColumn11.VisibleIndex = 9
+        '
+        'GridColumn12
+        '
+        Me.GridColumn12.Caption = "Costo Venta"
+        Me.GridColumn12.DisplayFormat.FormatString = "{0: #,#.00}"
+        Me.GridColumn12.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn12.FieldName = "COSTO_VENTA"
+        Me.GridColumn12.GroupFormat.FormatString = "{0: #,#.00}"
+        Me.GridColumn12.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn12.Name = "GridColumn12"
+        Me.GridColumn12.Visible = True
+        Me.GridColumn12.VisibleIndex = 10
+        '
+        'GridColumn13
+        '
+        Me.GridColumn13.Caption = "Descripción"
+        Me.GridColumn13.FieldName = "PRODUCTO"
+        Me.GridColumn13.Name = "GridColumn13"
+        Me.GridColumn13.Visible = True
+        Me.GridColumn13.VisibleIndex = 11
+        '
+        'GridColumn17
+        '
+        Me.GridColumn17.Caption = "Antiguedad"
+        Me.GridColumn17.FieldName = "ANTIGUEDAD"
+        Me.GridColumn17.Name = "GridColumn17"
+        Me.GridColumn17.Visible = True
+        Me.GridColumn17.VisibleIndex = 12
+        '
+        'GridColumn18
+        '
+        Me.GridColumn18.Caption = "PV Mayorista"
+        Me.GridColumn18.DisplayFormat.FormatString = "{0: #,#.00}"
+        Me.GridColumn18.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn18.FieldName = "PV_MAYORISTA"
+        Me.GridColumn18.GroupFormat.FormatString = "{0: #,#.00}"
+        Me.GridColumn18.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn18.Name = "GridColumn18"
+        Me.GridColumn18.Visible = True
+        Me.GridColumn18.VisibleIndex = 13
+        '
+        'GridColumn19
+        '
+        Me.GridColumn19.Caption = "Stock"
+        Me.GridColumn19.FieldName = "STOCK_MAYORISTA"
+        Me.GridColumn19.Name = "GridColumn19"
+        Me.GridColumn19.Visible = True
+        Me.GridColumn19.VisibleIndex = 14
+        '
+        'GridColumn22
+        '
+        Me.GridColumn22.Caption = "COLUMNORDER"
+        Me.GridColumn22.DisplayFormat.FormatString = "n"
+        Me.GridColumn22.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn22.FieldName = "COLUMNORDER"
+        Me.GridColumn22.GroupFormat.FormatString = "n"
+        Me.GridColumn22.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn22.Name = "GridColumn22"
+        '
+        'gcPrincipal
+        '
+        Me.gcPrincipal.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gcPrincipal.Location = New System.Drawing.Point(0, 40)
+        Me.gcPrincipal.LookAndFeel.SkinName = "Blue"
+        Me.gcPrincipal.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.gcPrincipal.MainView = Me.gvPrincipal
+        Me.gcPrincipal.Name = "gcPrincipal"
+        Me.gcPrincipal.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.chkEstado, Me.chkFlag})
+        Me.gcPrincipal.Size = New System.Drawing.Size(1140, 200)
+        Me.gcPrincipal.TabIndex = 1
+        Me.gcPrincipal.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.gvPrincipal})
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupControl1.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Flat
+        Me.GroupControl1.Controls.Add(Me.LabelControl7)
+        Me.GroupControl1.Controls.Add(Me.cbAlmacen)
+        Me.GroupControl1.Controls.Add(Me.Proveedor)
+        Me.GroupControl1.Controls.Add(Me.busCliente)
+        Me.GroupControl1.Controls.Add(Me.lblProgreso)
+        Me.GroupControl1.Controls.Add(Me.LabelControl6)
+        Me.GroupControl1.Controls.Add(Me.LabelControl5)
+        Me.GroupControl1.Controls.Add(Me.deFechaFin)
+        Me.GroupControl1.Controls.Add(Me.deFechaInicio)
+        Me.GroupControl1.Controls.Add(Me.btnBuscar)
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 0)
+        Me.GroupControl1.LookAndFeel.SkinName = "Blue"
+        Me.GroupControl1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.ShowCaption = False
+        Me.GroupControl1.Size = New System.Drawing.Size(1140, 38)
+        Me.GroupControl1.TabIndex = 9
+        '
+        'LabelControl7
+        '
+        Me.LabelControl7.Appearance.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelControl7.Location = New System.Drawing.Point(404, 13)
+        Me.LabelControl7.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.LabelControl7.Name = "LabelControl7"
+        Me.LabelControl7.Size = New System.Drawing.Size(54, 15)
+        Me.LabelControl7.TabIndex = 2304
+        Me.LabelControl7.Text = "Almacén :"
+        '
+        'cbAlmacen
+        '
+        Me.cbAlmacen.EditValue = ""
+        Me.cbAlmacen.Location = New System.Drawing.Point(465, 9)
+        Me.cbAlmacen.Name = "cbAlmacen"
+        Me.cbAlmacen.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.cbAlmacen.Properties.Appearance.Options.UseFont = True
+        Me.cbAlmacen.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.cbAlmacen.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.cbAlmacen.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.cbAlmacen.Properties.AppearanceDropDown.Options.UseFont = True
+        Me.cbAlmacen.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.cbAlmacen.Properties.DisplayMember = "almacen"
+        Me.cbAlmacen.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.CheckedListBoxItem() {New DevExpress.XtraEditors.Controls.CheckedListBoxItem("", "almacen"), New DevExpress.XtraEditors.Controls.CheckedListBoxItem("", "idalmacen")})
+        Me.cbAlmacen.Properties.LookAndFeel.SkinName = "Black"
+        Me.cbAlmacen.Properties.PopupResizeMode = DevExpress.XtraEditors.Controls.ResizeMode.LiveResize
+        Me.cbAlmacen.Properties.SelectAllItemCaption = "[Todos los Movimientos]"
+        Me.cbAlmacen.Properties.ValueMember = "idalmacen"
+        Me.cbAlmacen.Size = New System.Drawing.Size(250, 22)
+        Me.cbAlmacen.TabIndex = 2305
+        '
+        'Proveedor
+        '
+        Me.Proveedor.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Proveedor.Location = New System.Drawing.Point(15, 11)
+        Me.Proveedor.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
+        Me.Proveedor.Name = "Proveedor"
+        Me.Proveedor.Size = New System.Drawing.Size(48, 16)
+        Me.Proveedor.TabIndex = 2303
+        Me.Proveedor.Text = "Cliente :" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        '
+        'busCliente
+        '
+        Me.busCliente.ActivaLimpiarSinBusqueda = False
+        Me.busCliente.Agregar = False
+        Me.busCliente.CargarTodo = True
+        Me.busCliente.Codigo = Nothing
+        Me.busCliente.Descripcion = Nothing
+        Me.busCliente.Editar = False
+        Me.busCliente.Filtro = ""
+        Me.busCliente.Flag_Masivo = False
+        Me.busCliente.Flag_Sede_Central = False
+        Me.busCliente.Fuente = New System.Drawing.Font("Arial", 9.75!)
+        Me.busCliente.Location = New System.Drawing.Point(67, 9)
+        Me.busCliente.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.busCliente.Modulo = TelviZo.BusinessEntities.General.eModulo.Compras
+        Me.busCliente.Mostrar_Codigo = False
+        Me.busCliente.Name = "busCliente"
+        Me.busCliente.Siguiente_Control = True
+        Me.busCliente.Size = New System.Drawing.Size(321, 22)
+        Me.busCliente.TabIndex = 2302
+        Me.busCliente.Tabla = Nothing
+        Me.busCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.ClienteFijo
+        Me.busCliente.VerRegistro = False
+        '
+        'lblProgreso
+        '
+        Me.lblProgreso.Appearance.Font = New System.Drawing.Font("Tahoma", 9.25!)
+        Me.lblProgreso.Location = New System.Drawing.Point(1092, 11)
+        Me.lblProgreso.Name = "lblProgreso"
+        Me.lblProgreso.Size = New System.Drawing.Size(0, 14)
+        Me.lblProgreso.TabIndex = 230
+        Me.lblProgreso.Visible = False
+        '
+        'LabelControl6
+        '
+        Me.LabelControl6.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl6.Location = New System.Drawing.Point(875, 11)
+        Me.LabelControl6.Margin = New System.Windows.Forms.Padding(2)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Size = New System.Drawing.Size(16, 15)
+        Me.LabelControl6.TabIndex = 229
+        Me.LabelControl6.Text = "Al :"
+        '
+        'LabelControl5
+        '
+        Me.LabelControl5.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl5.Location = New System.Drawing.Point(726, 11)
+        Me.LabelControl5.Margin = New System.Windows.Forms.Padding(2)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(25, 15)
+        Me.LabelControl5.TabIndex = 228
+        Me.LabelControl5.Text = "Del :"
+        '
+        'deFechaFin
+        '
+        Me.deFechaFin.EditValue = Nothing
+        Me.deFechaFin.EnterMoveNextControl = True
+        Me.deFechaFin.Location = New System.Drawing.Point(895, 8)
+        Me.deFechaFin.Margin = New System.Windows.Forms.Padding(2)
+        Me.deFechaFin.Name = "deFechaFin"
+        Me.deFechaFin.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.deFechaFin.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.deFechaFin.Properties.Appearance.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDown.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDownHeader.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDownHeader.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDownHeaderHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDownHeaderHighlight.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDownHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDownHighlight.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceFocused.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceFocused.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.deFechaFin.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.deFechaFin.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.deFechaFin.Properties.CalendarView = DevExpress.XtraEditors.Repository.CalendarView.Classic
+        Me.deFechaFin.Properties.LookAndFeel.SkinName = "Blue"
+        Me.deFechaFin.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.deFechaFin.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTimeAdvancingCaret
+        Me.deFechaFin.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[True]
+        Me.deFechaFin.Size = New System.Drawing.Size(90, 22)
+        Me.deFechaFin.TabIndex = 2
+        '
+        'deFechaInicio
+        '
+        Me.deFechaInicio.EditValue = Nothing
+        Me.deFechaInicio.EnterMoveNextControl = True
+        Me.deFechaInicio.Location = New System.Drawing.Point(755, 8)
+        Me.deFechaInicio.Margin = New System.Windows.Forms.Padding(2)
+        Me.deFechaInicio.Name = "deFechaInicio"
+        Me.deFechaInicio.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.deFechaInicio.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.deFechaInicio.Properties.Appearance.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDown.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHeader.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHeader.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHeaderHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHeaderHighlight.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHighlight.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceFocused.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceFocused.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.deFechaInicio.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.deFechaInicio.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.deFechaInicio.Properties.CalendarView = DevExpress.XtraEditors.Repository.CalendarView.Classic
+        Me.deFechaInicio.Properties.LookAndFeel.SkinName = "Blue"
+        Me.deFechaInicio.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.deFechaInicio.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTimeAdvancingCaret
+        Me.deFechaInicio.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[True]
+        Me.deFechaInicio.Size = New System.Drawing.Size(90, 22)
+        Me.deFechaInicio.TabIndex = 1
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Appearance.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btnBuscar.Appearance.Options.UseFont = True
+        Me.btnBuscar.Image = CType(resources.GetObject("btnBuscar.Image"), System.Drawing.Image)
+        Me.btnBuscar.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.btnBuscar.Location = New System.Drawing.Point(1010, 4)
+        Me.btnBuscar.LookAndFeel.SkinName = "Blue"
+        Me.btnBuscar.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(33, 30)
+        Me.btnBuscar.TabIndex = 3
+        '
+        'ControlMuestrasEdit
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1140, 273)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.gcPrincipal)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.Name = "ControlMuestrasEdit"
+        Me.Text = "Control De Muestras"
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMarqueeProgressBar1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkEstado, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkFlag, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvPrincipal, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gcPrincipal, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        Me.GroupControl1.PerformLayout()
+        CType(Me.cbAlmacen.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaFin.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaFin.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaInicio.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaInicio.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents hiloDatos As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnNuevo As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnEditar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnAnular As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnEliminar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnExportar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnActualizar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnAuditoria As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnSalir As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BarAndDockingController1 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents beProgreso As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemMarqueeProgressBar1 As DevExpress.XtraEditors.Repository.RepositoryItemMarqueeProgressBar
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents gcPrincipal As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvPrincipal As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents chkEstado As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents chkFlag As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn8 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn12 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn13 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn14 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn15 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn16 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn17 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn18 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn19 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbAlmacen As DevExpress.XtraEditors.CheckedComboBoxEdit
+    Friend WithEvents Proveedor As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents busCliente As Mantenimientos.Win.UC_Buscador_Nuevo
+    Friend WithEvents lblProgreso As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deFechaFin As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents deFechaInicio As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents btnBuscar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridColumn20 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn21 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn22 As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,4 @@
+Partial Class DMVentas
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

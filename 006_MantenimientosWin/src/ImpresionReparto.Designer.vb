@@ -1,0 +1,189 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ImpresionReparto
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.Bar2 = New DevExpress.XtraBars.Bar()
+        Me.BarStaticItem1 = New DevExpress.XtraBars.BarStaticItem()
+        Me.Bar3 = New DevExpress.XtraBars.Bar()
+        Me.btnVistaPrevia = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController()
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.rgTipoImpresion = New DevExpress.XtraEditors.RadioGroup()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.rgTipoImpresion.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'BarManager1
+        '
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar2, Me.Bar3})
+        Me.BarManager1.Controller = Me.BarAndDockingController1
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+        Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnVistaPrevia, Me.btnSalir, Me.BarStaticItem1})
+        Me.BarManager1.MainMenu = Me.Bar2
+        Me.BarManager1.MaxItemId = 3
+        Me.BarManager1.StatusBar = Me.Bar3
+        '
+        'Bar2
+        '
+        Me.Bar2.BarName = "Main menu"
+        Me.Bar2.DockCol = 0
+        Me.Bar2.DockRow = 0
+        Me.Bar2.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.Bar2.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(DevExpress.XtraBars.BarLinkUserDefines.PaintStyle, Me.BarStaticItem1, DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph)})
+        Me.Bar2.OptionsBar.MultiLine = True
+        Me.Bar2.OptionsBar.UseWholeRow = True
+        Me.Bar2.Text = "Main menu"
+        '
+        'BarStaticItem1
+        '
+        Me.BarStaticItem1.Appearance.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.BarStaticItem1.Appearance.Options.UseFont = True
+        Me.BarStaticItem1.Caption = "Tipo de Impresión"
+        Me.BarStaticItem1.Glyph = My.Resources.Resources.green_button
+        Me.BarStaticItem1.Id = 2
+        Me.BarStaticItem1.Name = "BarStaticItem1"
+        Me.BarStaticItem1.TextAlignment = System.Drawing.StringAlignment.Near
+        '
+        'Bar3
+        '
+        Me.Bar3.Appearance.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Bar3.Appearance.Options.UseFont = True
+        Me.Bar3.BarName = "Status bar"
+        Me.Bar3.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.Bar3.DockCol = 0
+        Me.Bar3.DockRow = 0
+        Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnVistaPrevia), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir)})
+        Me.Bar3.OptionsBar.AllowQuickCustomization = False
+        Me.Bar3.OptionsBar.DrawDragBorder = False
+        Me.Bar3.OptionsBar.UseWholeRow = True
+        Me.Bar3.Text = "Status bar"
+        '
+        'btnVistaPrevia
+        '
+        Me.btnVistaPrevia.Caption = "Vistra previa"
+        Me.btnVistaPrevia.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Right
+        Me.btnVistaPrevia.Id = 0
+        Me.btnVistaPrevia.LargeGlyph = My.Resources.Resources.printer
+        Me.btnVistaPrevia.Name = "btnVistaPrevia"
+        '
+        'btnSalir
+        '
+        Me.btnSalir.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Far
+        Me.btnSalir.Caption = "Salir"
+        Me.btnSalir.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Right
+        Me.btnSalir.Id = 1
+        Me.btnSalir.LargeGlyph = My.Resources.Resources._next
+        Me.btnSalir.Name = "btnSalir"
+        '
+        'BarAndDockingController1
+        '
+        Me.BarAndDockingController1.LookAndFeel.SkinName = "Black"
+        Me.BarAndDockingController1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.BarAndDockingController1.PropertiesBar.AllowLinkLighting = False
+        '
+        'barDockControlTop
+        '
+        Me.barDockControlTop.CausesValidation = False
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlTop.Size = New System.Drawing.Size(304, 30)
+        '
+        'barDockControlBottom
+        '
+        Me.barDockControlBottom.CausesValidation = False
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 104)
+        Me.barDockControlBottom.Size = New System.Drawing.Size(304, 34)
+        '
+        'barDockControlLeft
+        '
+        Me.barDockControlLeft.CausesValidation = False
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Location = New System.Drawing.Point(0, 30)
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 74)
+        '
+        'barDockControlRight
+        '
+        Me.barDockControlRight.CausesValidation = False
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Location = New System.Drawing.Point(304, 30)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 74)
+        '
+        'rgTipoImpresion
+        '
+        Me.rgTipoImpresion.EditValue = "C"
+        Me.rgTipoImpresion.Location = New System.Drawing.Point(26, 53)
+        Me.rgTipoImpresion.MenuManager = Me.BarManager1
+        Me.rgTipoImpresion.Name = "rgTipoImpresion"
+        Me.rgTipoImpresion.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.rgTipoImpresion.Properties.Appearance.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.rgTipoImpresion.Properties.Appearance.Options.UseBackColor = True
+        Me.rgTipoImpresion.Properties.Appearance.Options.UseFont = True
+        Me.rgTipoImpresion.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.rgTipoImpresion.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("C", "Consolidado"), New DevExpress.XtraEditors.Controls.RadioGroupItem("D", "Detallado")})
+        Me.rgTipoImpresion.Properties.LookAndFeel.SkinName = "Black"
+        Me.rgTipoImpresion.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.rgTipoImpresion.Size = New System.Drawing.Size(288, 32)
+        Me.rgTipoImpresion.TabIndex = 4
+        '
+        'ImpresionReparto
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(304, 138)
+        Me.Controls.Add(Me.rgTipoImpresion)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "ImpresionReparto"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Tipo de Impresión"
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.rgTipoImpresion.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar2 As DevExpress.XtraBars.Bar
+    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnVistaPrevia As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnSalir As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BarAndDockingController1 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents rgTipoImpresion As DevExpress.XtraEditors.RadioGroup
+End Class

@@ -1,0 +1,397 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Man_CentrosComerciales
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Man_CentrosComerciales))
+        Dim StyleFormatCondition1 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Dim StyleFormatCondition2 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Me.check = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.Bar2 = New DevExpress.XtraBars.Bar()
+        Me.btnNuevo = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnEditar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnActualizar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnAuditoria = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btImprimir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController()
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.BarStaticItem1 = New DevExpress.XtraBars.BarStaticItem()
+        Me.btnImprimir = New DevExpress.XtraBars.BarButtonItem()
+        Me.RepositoryItemCheckEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.cmdSalir = New DevExpress.XtraEditors.SimpleButton()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.idcentro_comercial = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.centro_comercial = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.XtraGridBlending1 = New DevExpress.XtraGrid.Blending.XtraGridBlending()
+        CType(Me.check, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemCheckEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'check
+        '
+        Me.check.AutoHeight = False
+        Me.check.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.check.Name = "check"
+        Me.check.ValueChecked = "01"
+        Me.check.ValueUnchecked = "02"
+        '
+        'AlertControl1
+        '
+        Me.AlertControl1.LookAndFeel.SkinName = "Blue"
+        Me.AlertControl1.LookAndFeel.UseDefaultLookAndFeel = False
+        '
+        'BarManager1
+        '
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar2})
+        Me.BarManager1.Controller = Me.BarAndDockingController1
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+        Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnSalir, Me.btnExportar, Me.BarStaticItem1, Me.btnNuevo, Me.btnEditar, Me.btnActualizar, Me.btnAuditoria, Me.btnImprimir, Me.btImprimir})
+        Me.BarManager1.MaxItemId = 89
+        Me.BarManager1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemCheckEdit1})
+        Me.BarManager1.StatusBar = Me.Bar2
+        '
+        'Bar2
+        '
+        Me.Bar2.BarAppearance.Normal.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Bar2.BarAppearance.Normal.Options.UseFont = True
+        Me.Bar2.BarName = "Custom 4"
+        Me.Bar2.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.Bar2.DockCol = 0
+        Me.Bar2.DockRow = 0
+        Me.Bar2.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.Bar2.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnNuevo, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEditar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExportar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnActualizar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAuditoria, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir), New DevExpress.XtraBars.LinkPersistInfo(Me.btImprimir, True)})
+        Me.Bar2.OptionsBar.AllowQuickCustomization = False
+        Me.Bar2.OptionsBar.DrawDragBorder = False
+        Me.Bar2.OptionsBar.MultiLine = True
+        Me.Bar2.OptionsBar.UseWholeRow = True
+        Me.Bar2.Text = "Custom 4"
+        '
+        'btnNuevo
+        '
+        Me.btnNuevo.Caption = "Nuevo [F1]"
+        Me.btnNuevo.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnNuevo.Id = 79
+        Me.btnNuevo.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btnNuevo.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnNuevo.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F1)
+        Me.btnNuevo.LargeGlyph = CType(resources.GetObject("btnNuevo.LargeGlyph"), System.Drawing.Image)
+        Me.btnNuevo.Name = "btnNuevo"
+        '
+        'btnEditar
+        '
+        Me.btnEditar.Caption = "Editar [F2]"
+        Me.btnEditar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnEditar.Id = 81
+        Me.btnEditar.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnEditar.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnEditar.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F2)
+        Me.btnEditar.LargeGlyph = CType(resources.GetObject("btnEditar.LargeGlyph"), System.Drawing.Image)
+        Me.btnEditar.Name = "btnEditar"
+        '
+        'btnExportar
+        '
+        Me.btnExportar.Caption = "Exportar [F4]"
+        Me.btnExportar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnExportar.Id = 76
+        Me.btnExportar.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btnExportar.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnExportar.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F4)
+        Me.btnExportar.LargeGlyph = CType(resources.GetObject("btnExportar.LargeGlyph"), System.Drawing.Image)
+        Me.btnExportar.Name = "btnExportar"
+        '
+        'btnActualizar
+        '
+        Me.btnActualizar.Caption = "Actualizar [F5]"
+        Me.btnActualizar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnActualizar.Id = 83
+        Me.btnActualizar.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btnActualizar.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnActualizar.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F5)
+        Me.btnActualizar.LargeGlyph = CType(resources.GetObject("btnActualizar.LargeGlyph"), System.Drawing.Image)
+        Me.btnActualizar.Name = "btnActualizar"
+        '
+        'btnAuditoria
+        '
+        Me.btnAuditoria.Caption = "Auditoria [F12]"
+        Me.btnAuditoria.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnAuditoria.Id = 86
+        Me.btnAuditoria.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btnAuditoria.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnAuditoria.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F12)
+        Me.btnAuditoria.LargeGlyph = CType(resources.GetObject("btnAuditoria.LargeGlyph"), System.Drawing.Image)
+        Me.btnAuditoria.Name = "btnAuditoria"
+        Me.btnAuditoria.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'btnSalir
+        '
+        Me.btnSalir.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.btnSalir.Caption = "Salir [ESC]"
+        Me.btnSalir.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnSalir.Id = 74
+        Me.btnSalir.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSalir.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnSalir.LargeGlyph = CType(resources.GetObject("btnSalir.LargeGlyph"), System.Drawing.Image)
+        Me.btnSalir.Name = "btnSalir"
+        '
+        'btImprimir
+        '
+        Me.btImprimir.Caption = "Imprimir"
+        Me.btImprimir.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btImprimir.Id = 88
+        Me.btImprimir.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btImprimir.ItemAppearance.Normal.Options.UseFont = True
+        Me.btImprimir.LargeGlyph = My.Resources.Resources.printer1
+        Me.btImprimir.Name = "btImprimir"
+        Me.btImprimir.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'BarAndDockingController1
+        '
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaption.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaption.Options.UseFont = True
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaption.Options.UseTextOptions = True
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaption.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaptionActive.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaptionActive.Options.UseFont = True
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaptionActive.Options.UseTextOptions = True
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaptionActive.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.BarAndDockingController1.AppearancesRibbon.PageGroupCaption.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarAndDockingController1.AppearancesRibbon.PageGroupCaption.Options.UseFont = True
+        Me.BarAndDockingController1.LookAndFeel.SkinName = "Blue"
+        Me.BarAndDockingController1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.BarAndDockingController1.PropertiesBar.AllowLinkLighting = False
+        Me.BarAndDockingController1.PropertiesBar.DefaultGlyphSize = New System.Drawing.Size(16, 16)
+        Me.BarAndDockingController1.PropertiesBar.DefaultLargeGlyphSize = New System.Drawing.Size(32, 32)
+        '
+        'barDockControlTop
+        '
+        Me.barDockControlTop.CausesValidation = False
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlTop.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.barDockControlTop.Size = New System.Drawing.Size(1112, 0)
+        '
+        'barDockControlBottom
+        '
+        Me.barDockControlBottom.CausesValidation = False
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 714)
+        Me.barDockControlBottom.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.barDockControlBottom.Size = New System.Drawing.Size(1112, 40)
+        '
+        'barDockControlLeft
+        '
+        Me.barDockControlLeft.CausesValidation = False
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlLeft.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 714)
+        '
+        'barDockControlRight
+        '
+        Me.barDockControlRight.CausesValidation = False
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Location = New System.Drawing.Point(1112, 0)
+        Me.barDockControlRight.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 714)
+        '
+        'BarStaticItem1
+        '
+        Me.BarStaticItem1.Border = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.BarStaticItem1.Caption = "Almacenes"
+        Me.BarStaticItem1.Glyph = CType(resources.GetObject("BarStaticItem1.Glyph"), System.Drawing.Image)
+        Me.BarStaticItem1.Id = 77
+        Me.BarStaticItem1.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarStaticItem1.ItemAppearance.Normal.Options.UseFont = True
+        Me.BarStaticItem1.Name = "BarStaticItem1"
+        Me.BarStaticItem1.TextAlignment = System.Drawing.StringAlignment.Near
+        '
+        'btnImprimir
+        '
+        Me.btnImprimir.Caption = "Imprimir"
+        Me.btnImprimir.Id = 87
+        Me.btnImprimir.Name = "btnImprimir"
+        '
+        'RepositoryItemCheckEdit1
+        '
+        Me.RepositoryItemCheckEdit1.AutoHeight = False
+        Me.RepositoryItemCheckEdit1.Name = "RepositoryItemCheckEdit1"
+        '
+        'cmdSalir
+        '
+        Me.cmdSalir.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.cmdSalir.Location = New System.Drawing.Point(-292, 473)
+        Me.cmdSalir.Margin = New System.Windows.Forms.Padding(4)
+        Me.cmdSalir.Name = "cmdSalir"
+        Me.cmdSalir.Size = New System.Drawing.Size(92, 29)
+        Me.cmdSalir.TabIndex = 8
+        Me.cmdSalir.TabStop = False
+        Me.cmdSalir.Text = "cmdSalir"
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.EmbeddedNavigator.Margin = New System.Windows.Forms.Padding(1)
+        Me.GridControl1.Location = New System.Drawing.Point(0, 0)
+        Me.GridControl1.LookAndFeel.SkinName = "Blue"
+        Me.GridControl1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.GridControl1.MainView = Me.GridView2
+        Me.GridControl1.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.check})
+        Me.GridControl1.Size = New System.Drawing.Size(1112, 714)
+        Me.GridControl1.TabIndex = 10
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView2})
+        '
+        'GridView2
+        '
+        Me.GridView2.Appearance.FooterPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GridView2.Appearance.FooterPanel.Options.UseFont = True
+        Me.GridView2.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GridView2.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView2.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GridView2.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridView2.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.idcentro_comercial, Me.centro_comercial})
+        Me.GridView2.FixedLineWidth = 1
+        Me.GridView2.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.RowFocus
+        StyleFormatCondition1.ApplyToRow = True
+        StyleFormatCondition1.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition1.Value1 = "01"
+        StyleFormatCondition2.ApplyToRow = True
+        StyleFormatCondition2.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition2.Value1 = "02"
+        Me.GridView2.FormatConditions.AddRange(New DevExpress.XtraGrid.StyleFormatCondition() {StyleFormatCondition1, StyleFormatCondition2})
+        Me.GridView2.GridControl = Me.GridControl1
+        Me.GridView2.GroupFormat = "{2}  {1}"
+        Me.GridView2.GroupPanelText = "Arrastre aqui las columnas que desea agrupar"
+        Me.GridView2.Name = "GridView2"
+        Me.GridView2.OptionsBehavior.AllowIncrementalSearch = True
+        Me.GridView2.OptionsBehavior.Editable = False
+        Me.GridView2.OptionsPrint.AutoWidth = False
+        Me.GridView2.OptionsPrint.PrintDetails = True
+        Me.GridView2.OptionsPrint.PrintFilterInfo = True
+        Me.GridView2.OptionsSelection.MultiSelect = True
+        Me.GridView2.OptionsView.AutoCalcPreviewLineCount = True
+        Me.GridView2.OptionsView.ColumnAutoWidth = False
+        Me.GridView2.OptionsView.HeaderFilterButtonShowMode = DevExpress.XtraEditors.Controls.FilterButtonShowMode.SmartTag
+        Me.GridView2.OptionsView.ShowAutoFilterRow = True
+        Me.GridView2.OptionsView.ShowFilterPanelMode = DevExpress.XtraGrid.Views.Base.ShowFilterPanelMode.Never
+        Me.GridView2.OptionsView.ShowFooter = True
+        Me.GridView2.OptionsView.ShowGroupPanel = False
+        Me.GridView2.PaintStyleName = "Skin"
+        '
+        'idcentro_comercial
+        '
+        Me.idcentro_comercial.Caption = "Código"
+        Me.idcentro_comercial.FieldName = "idcentro_comercial"
+        Me.idcentro_comercial.Name = "idcentro_comercial"
+        Me.idcentro_comercial.Visible = True
+        Me.idcentro_comercial.VisibleIndex = 0
+        Me.idcentro_comercial.Width = 92
+        '
+        'centro_comercial
+        '
+        Me.centro_comercial.Caption = "Descripción"
+        Me.centro_comercial.FieldName = "centro_comercial"
+        Me.centro_comercial.Name = "centro_comercial"
+        Me.centro_comercial.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "codigo_marca", "Total de registros: {0: #,#0}")})
+        Me.centro_comercial.Visible = True
+        Me.centro_comercial.VisibleIndex = 1
+        Me.centro_comercial.Width = 125
+        '
+        'XtraGridBlending1
+        '
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("Empty", 255)
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("FocusedRow", 20)
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("SelectedRow", 20)
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("Row", 255)
+        Me.XtraGridBlending1.GridControl = Me.GridControl1
+        '
+        'Man_CentrosComerciales
+        '
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(11.0!, 23.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.cmdSalir
+        Me.ClientSize = New System.Drawing.Size(1112, 754)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.cmdSalir)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.LookAndFeel.SkinName = "Blue"
+        Me.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.Name = "Man_CentrosComerciales"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Centros Comerciales"
+        CType(Me.check, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemCheckEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarAndDockingController1 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents Bar2 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnSalir As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnExportar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnNuevo As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnEditar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents cmdSalir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnActualizar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents centro_comercial As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents check As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents XtraGridBlending1 As DevExpress.XtraGrid.Blending.XtraGridBlending
+    Friend WithEvents btnAuditoria As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents idcentro_comercial As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btImprimir As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnImprimir As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,631 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Man_Reposiciones_SOQ
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Man_Reposiciones_SOQ))
+        Dim FormatConditionRuleValue1 As DevExpress.XtraEditors.FormatConditionRuleValue = New DevExpress.XtraEditors.FormatConditionRuleValue()
+        Dim GridFormatRule1 As DevExpress.XtraGrid.GridFormatRule = New DevExpress.XtraGrid.GridFormatRule()
+        Dim FormatConditionRuleValue2 As DevExpress.XtraEditors.FormatConditionRuleValue = New DevExpress.XtraEditors.FormatConditionRuleValue()
+        Dim GridFormatRule2 As DevExpress.XtraGrid.GridFormatRule = New DevExpress.XtraGrid.GridFormatRule()
+        Me.descripcionlocal = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.check = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
+        Me.Bar2 = New DevExpress.XtraBars.Bar()
+        Me.btnNuevo = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnEditar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnActualizar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnAuditoria = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController(Me.components)
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.BarStaticItem1 = New DevExpress.XtraBars.BarStaticItem()
+        Me.RepositoryItemCheckEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.cmdSalir = New DevExpress.XtraEditors.SimpleButton()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.idlocal = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.temporadasku = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.marcatienda = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.marcaproducto = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.codtienda = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.categoria = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.linea = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.marcasku = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.coleccionsku = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.sku = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.descripcionsku = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.parametro_maximo = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.iop_units = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.outl_units = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.outline_maximo_un = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.stock_tienda = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.transito_tienda = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.soq = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.pedido = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.disponible_cd = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.disponible_real = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.prioridad = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.fecha_registro = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.XtraGridBlending1 = New DevExpress.XtraGrid.Blending.XtraGridBlending()
+        Me.parametro_minimo = New DevExpress.XtraGrid.Columns.GridColumn()
+        CType(Me.check, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemCheckEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'descripcionlocal
+        '
+        Me.descripcionlocal.Caption = "Descripción local"
+        Me.descripcionlocal.FieldName = "descripcionlocal"
+        Me.descripcionlocal.Name = "descripcionlocal"
+        Me.descripcionlocal.Visible = True
+        Me.descripcionlocal.VisibleIndex = 4
+        Me.descripcionlocal.Width = 104
+        '
+        'check
+        '
+        Me.check.AutoHeight = False
+        Me.check.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.check.Name = "check"
+        Me.check.ValueChecked = "01"
+        Me.check.ValueUnchecked = "02"
+        '
+        'AlertControl1
+        '
+        Me.AlertControl1.LookAndFeel.SkinName = "Blue"
+        Me.AlertControl1.LookAndFeel.UseDefaultLookAndFeel = False
+        '
+        'BarManager1
+        '
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar2})
+        Me.BarManager1.Controller = Me.BarAndDockingController1
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+        Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnSalir, Me.btnExportar, Me.BarStaticItem1, Me.btnNuevo, Me.btnEditar, Me.btnActualizar, Me.btnAuditoria})
+        Me.BarManager1.MaxItemId = 87
+        Me.BarManager1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemCheckEdit1})
+        Me.BarManager1.StatusBar = Me.Bar2
+        '
+        'Bar2
+        '
+        Me.Bar2.BarAppearance.Normal.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Bar2.BarAppearance.Normal.Options.UseFont = True
+        Me.Bar2.BarName = "Custom 4"
+        Me.Bar2.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.Bar2.DockCol = 0
+        Me.Bar2.DockRow = 0
+        Me.Bar2.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.Bar2.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnNuevo, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEditar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExportar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnActualizar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAuditoria, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir)})
+        Me.Bar2.OptionsBar.AllowQuickCustomization = False
+        Me.Bar2.OptionsBar.DrawDragBorder = False
+        Me.Bar2.OptionsBar.MultiLine = True
+        Me.Bar2.OptionsBar.UseWholeRow = True
+        Me.Bar2.Text = "Custom 4"
+        '
+        'btnNuevo
+        '
+        Me.btnNuevo.Caption = "Nuevo [F1]"
+        Me.btnNuevo.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnNuevo.Id = 79
+        Me.btnNuevo.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btnNuevo.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnNuevo.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F1)
+        Me.btnNuevo.LargeGlyph = CType(resources.GetObject("btnNuevo.LargeGlyph"), System.Drawing.Image)
+        Me.btnNuevo.Name = "btnNuevo"
+        Me.btnNuevo.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'btnEditar
+        '
+        Me.btnEditar.Caption = "Editar [F2]"
+        Me.btnEditar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnEditar.Id = 81
+        Me.btnEditar.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnEditar.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnEditar.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F2)
+        Me.btnEditar.LargeGlyph = CType(resources.GetObject("btnEditar.LargeGlyph"), System.Drawing.Image)
+        Me.btnEditar.Name = "btnEditar"
+        Me.btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'btnExportar
+        '
+        Me.btnExportar.Caption = "Exportar [F4]"
+        Me.btnExportar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnExportar.Id = 76
+        Me.btnExportar.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btnExportar.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnExportar.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F4)
+        Me.btnExportar.LargeGlyph = CType(resources.GetObject("btnExportar.LargeGlyph"), System.Drawing.Image)
+        Me.btnExportar.Name = "btnExportar"
+        '
+        'btnActualizar
+        '
+        Me.btnActualizar.Caption = "Actualizar [F5]"
+        Me.btnActualizar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnActualizar.Id = 83
+        Me.btnActualizar.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btnActualizar.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnActualizar.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F5)
+        Me.btnActualizar.LargeGlyph = CType(resources.GetObject("btnActualizar.LargeGlyph"), System.Drawing.Image)
+        Me.btnActualizar.Name = "btnActualizar"
+        '
+        'btnAuditoria
+        '
+        Me.btnAuditoria.Caption = "Importar [F12]"
+        Me.btnAuditoria.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnAuditoria.Id = 86
+        Me.btnAuditoria.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btnAuditoria.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnAuditoria.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F12)
+        Me.btnAuditoria.LargeGlyph = Global.Mantenimientos.Win.My.Resources.Resources.book_search
+        Me.btnAuditoria.Name = "btnAuditoria"
+        Me.btnAuditoria.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'btnSalir
+        '
+        Me.btnSalir.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.btnSalir.Caption = "Salir [ESC]"
+        Me.btnSalir.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
+        Me.btnSalir.Id = 74
+        Me.btnSalir.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSalir.ItemAppearance.Normal.Options.UseFont = True
+        Me.btnSalir.LargeGlyph = CType(resources.GetObject("btnSalir.LargeGlyph"), System.Drawing.Image)
+        Me.btnSalir.Name = "btnSalir"
+        '
+        'BarAndDockingController1
+        '
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaption.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaption.Options.UseFont = True
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaption.Options.UseTextOptions = True
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaption.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaptionActive.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaptionActive.Options.UseFont = True
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaptionActive.Options.UseTextOptions = True
+        Me.BarAndDockingController1.AppearancesDocking.PanelCaptionActive.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.BarAndDockingController1.AppearancesRibbon.PageGroupCaption.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarAndDockingController1.AppearancesRibbon.PageGroupCaption.Options.UseFont = True
+        Me.BarAndDockingController1.LookAndFeel.SkinName = "Blue"
+        Me.BarAndDockingController1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.BarAndDockingController1.PropertiesBar.AllowLinkLighting = False
+        Me.BarAndDockingController1.PropertiesBar.DefaultGlyphSize = New System.Drawing.Size(16, 16)
+        Me.BarAndDockingController1.PropertiesBar.DefaultLargeGlyphSize = New System.Drawing.Size(32, 32)
+        '
+        'barDockControlTop
+        '
+        Me.barDockControlTop.CausesValidation = False
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlTop.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.barDockControlTop.Size = New System.Drawing.Size(1112, 0)
+        '
+        'barDockControlBottom
+        '
+        Me.barDockControlBottom.CausesValidation = False
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 720)
+        Me.barDockControlBottom.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.barDockControlBottom.Size = New System.Drawing.Size(1112, 34)
+        '
+        'barDockControlLeft
+        '
+        Me.barDockControlLeft.CausesValidation = False
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlLeft.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 720)
+        '
+        'barDockControlRight
+        '
+        Me.barDockControlRight.CausesValidation = False
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Location = New System.Drawing.Point(1112, 0)
+        Me.barDockControlRight.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 720)
+        '
+        'BarStaticItem1
+        '
+        Me.BarStaticItem1.Border = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.BarStaticItem1.Caption = "Almacenes"
+        Me.BarStaticItem1.Glyph = CType(resources.GetObject("BarStaticItem1.Glyph"), System.Drawing.Image)
+        Me.BarStaticItem1.Id = 77
+        Me.BarStaticItem1.ItemAppearance.Normal.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BarStaticItem1.ItemAppearance.Normal.Options.UseFont = True
+        Me.BarStaticItem1.Name = "BarStaticItem1"
+        Me.BarStaticItem1.TextAlignment = System.Drawing.StringAlignment.Near
+        '
+        'RepositoryItemCheckEdit1
+        '
+        Me.RepositoryItemCheckEdit1.AutoHeight = False
+        Me.RepositoryItemCheckEdit1.Name = "RepositoryItemCheckEdit1"
+        '
+        'cmdSalir
+        '
+        Me.cmdSalir.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.cmdSalir.Location = New System.Drawing.Point(-292, 473)
+        Me.cmdSalir.Margin = New System.Windows.Forms.Padding(4)
+        Me.cmdSalir.Name = "cmdSalir"
+        Me.cmdSalir.Size = New System.Drawing.Size(92, 29)
+        Me.cmdSalir.TabIndex = 8
+        Me.cmdSalir.TabStop = False
+        Me.cmdSalir.Text = "cmdSalir"
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.EmbeddedNavigator.Margin = New System.Windows.Forms.Padding(1)
+        Me.GridControl1.Location = New System.Drawing.Point(0, 0)
+        Me.GridControl1.LookAndFeel.SkinName = "Blue"
+        Me.GridControl1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.GridControl1.MainView = Me.GridView2
+        Me.GridControl1.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.check})
+        Me.GridControl1.Size = New System.Drawing.Size(1112, 720)
+        Me.GridControl1.TabIndex = 10
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView2})
+        '
+        'GridView2
+        '
+        Me.GridView2.Appearance.FooterPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GridView2.Appearance.FooterPanel.Options.UseFont = True
+        Me.GridView2.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GridView2.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView2.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GridView2.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridView2.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.idlocal, Me.temporadasku, Me.marcatienda, Me.marcaproducto, Me.codtienda, Me.descripcionlocal, Me.categoria, Me.linea, Me.marcasku, Me.coleccionsku, Me.sku, Me.descripcionsku, Me.parametro_maximo, Me.iop_units, Me.outl_units, Me.outline_maximo_un, Me.stock_tienda, Me.transito_tienda, Me.soq, Me.pedido, Me.disponible_cd, Me.disponible_real, Me.prioridad, Me.fecha_registro, Me.parametro_minimo})
+        Me.GridView2.FixedLineWidth = 1
+        Me.GridView2.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.RowFocus
+        GridFormatRule1.ApplyToRow = True
+        GridFormatRule1.Column = Me.descripcionlocal
+        GridFormatRule1.Name = "Format0"
+        FormatConditionRuleValue1.Condition = DevExpress.XtraEditors.FormatCondition.Equal
+        FormatConditionRuleValue1.Value1 = "01"
+        GridFormatRule1.Rule = FormatConditionRuleValue1
+        GridFormatRule2.ApplyToRow = True
+        GridFormatRule2.Column = Me.descripcionlocal
+        GridFormatRule2.Name = "Format1"
+        FormatConditionRuleValue2.Condition = DevExpress.XtraEditors.FormatCondition.Equal
+        FormatConditionRuleValue2.Value1 = "02"
+        GridFormatRule2.Rule = FormatConditionRuleValue2
+        Me.GridView2.FormatRules.Add(GridFormatRule1)
+        Me.GridView2.FormatRules.Add(GridFormatRule2)
+        Me.GridView2.GridControl = Me.GridControl1
+        Me.GridView2.GroupFormat = "{2}  {1}"
+        Me.GridView2.GroupPanelText = "Arrastre aqui las columnas que desea agrupar"
+        Me.GridView2.Name = "GridView2"
+        Me.GridView2.OptionsBehavior.AllowIncrementalSearch = True
+        Me.GridView2.OptionsBehavior.Editable = False
+        Me.GridView2.OptionsPrint.AutoWidth = False
+        Me.GridView2.OptionsPrint.PrintDetails = True
+        Me.GridView2.OptionsPrint.PrintFilterInfo = True
+        Me.GridView2.OptionsSelection.MultiSelect = True
+        Me.GridView2.OptionsView.AutoCalcPreviewLineCount = True
+        Me.GridView2.OptionsView.ColumnAutoWidth = False
+        Me.GridView2.OptionsView.EnableAppearanceEvenRow = True
+        Me.GridView2.OptionsView.HeaderFilterButtonShowMode = DevExpress.XtraEditors.Controls.FilterButtonShowMode.Button
+        Me.GridView2.OptionsView.ShowAutoFilterRow = True
+        Me.GridView2.OptionsView.ShowFilterPanelMode = DevExpress.XtraGrid.Views.Base.ShowFilterPanelMode.Never
+        Me.GridView2.OptionsView.ShowFooter = True
+        Me.GridView2.OptionsView.ShowGroupPanel = False
+        '
+        'idlocal
+        '
+        Me.idlocal.Caption = "idlocal"
+        Me.idlocal.FieldName = "idlocal"
+        Me.idlocal.Name = "idlocal"
+        Me.idlocal.Width = 70
+        '
+        'temporadasku
+        '
+        Me.temporadasku.Caption = "Temporada SKU"
+        Me.temporadasku.FieldName = "temporadasku"
+        Me.temporadasku.Name = "temporadasku"
+        Me.temporadasku.Visible = True
+        Me.temporadasku.VisibleIndex = 0
+        Me.temporadasku.Width = 100
+        '
+        'marcatienda
+        '
+        Me.marcatienda.Caption = "Marca Tienda"
+        Me.marcatienda.FieldName = "marcatienda"
+        Me.marcatienda.Name = "marcatienda"
+        Me.marcatienda.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "idlocal", "Total de registros: {0: #,#0}")})
+        Me.marcatienda.Visible = True
+        Me.marcatienda.VisibleIndex = 1
+        Me.marcatienda.Width = 125
+        '
+        'marcaproducto
+        '
+        Me.marcaproducto.Caption = "Marca Producto"
+        Me.marcaproducto.FieldName = "marcaproducto"
+        Me.marcaproducto.Name = "marcaproducto"
+        Me.marcaproducto.Visible = True
+        Me.marcaproducto.VisibleIndex = 2
+        Me.marcaproducto.Width = 99
+        '
+        'codtienda
+        '
+        Me.codtienda.Caption = "código Tienda"
+        Me.codtienda.FieldName = "codtienda"
+        Me.codtienda.Name = "codtienda"
+        Me.codtienda.Visible = True
+        Me.codtienda.VisibleIndex = 3
+        Me.codtienda.Width = 88
+        '
+        'categoria
+        '
+        Me.categoria.Caption = "Categoría"
+        Me.categoria.FieldName = "categoria"
+        Me.categoria.Name = "categoria"
+        Me.categoria.Visible = True
+        Me.categoria.VisibleIndex = 5
+        '
+        'linea
+        '
+        Me.linea.Caption = "Línea"
+        Me.linea.FieldName = "linea"
+        Me.linea.Name = "linea"
+        Me.linea.Visible = True
+        Me.linea.VisibleIndex = 6
+        Me.linea.Width = 73
+        '
+        'marcasku
+        '
+        Me.marcasku.Caption = "Marca SKU"
+        Me.marcasku.FieldName = "marcasku"
+        Me.marcasku.Name = "marcasku"
+        Me.marcasku.Visible = True
+        Me.marcasku.VisibleIndex = 7
+        '
+        'coleccionsku
+        '
+        Me.coleccionsku.Caption = "Colección SKU"
+        Me.coleccionsku.FieldName = "coleccionsku"
+        Me.coleccionsku.Name = "coleccionsku"
+        Me.coleccionsku.Visible = True
+        Me.coleccionsku.VisibleIndex = 8
+        Me.coleccionsku.Width = 88
+        '
+        'sku
+        '
+        Me.sku.Caption = "SKU"
+        Me.sku.FieldName = "sku"
+        Me.sku.Name = "sku"
+        Me.sku.Visible = True
+        Me.sku.VisibleIndex = 9
+        '
+        'descripcionsku
+        '
+        Me.descripcionsku.Caption = "Descripción SKU"
+        Me.descripcionsku.FieldName = "descripcionsku"
+        Me.descripcionsku.Name = "descripcionsku"
+        Me.descripcionsku.Visible = True
+        Me.descripcionsku.VisibleIndex = 10
+        Me.descripcionsku.Width = 100
+        '
+        'parametro_maximo
+        '
+        Me.parametro_maximo.Caption = "Paràmetro Max."
+        Me.parametro_maximo.FieldName = "parametro_maximo"
+        Me.parametro_maximo.Name = "parametro_maximo"
+        Me.parametro_maximo.Visible = True
+        Me.parametro_maximo.VisibleIndex = 11
+        Me.parametro_maximo.Width = 101
+        '
+        'iop_units
+        '
+        Me.iop_units.Caption = "IOP Units (SS+LT)"
+        Me.iop_units.FieldName = "iop_units"
+        Me.iop_units.Name = "iop_units"
+        Me.iop_units.Visible = True
+        Me.iop_units.VisibleIndex = 12
+        Me.iop_units.Width = 111
+        '
+        'outl_units
+        '
+        Me.outl_units.Caption = "OUTL units (IOP+OC)"
+        Me.outl_units.FieldName = "outl_units"
+        Me.outl_units.Name = "outl_units"
+        Me.outl_units.Visible = True
+        Me.outl_units.VisibleIndex = 13
+        Me.outl_units.Width = 127
+        '
+        'outline_maximo_un
+        '
+        Me.outline_maximo_un.Caption = "Tope (UN)"
+        Me.outline_maximo_un.FieldName = "outline_maximo_un"
+        Me.outline_maximo_un.Name = "outline_maximo_un"
+        Me.outline_maximo_un.Visible = True
+        Me.outline_maximo_un.VisibleIndex = 14
+        '
+        'stock_tienda
+        '
+        Me.stock_tienda.Caption = "Stock Tienda"
+        Me.stock_tienda.FieldName = "stock_tienda"
+        Me.stock_tienda.Name = "stock_tienda"
+        Me.stock_tienda.Visible = True
+        Me.stock_tienda.VisibleIndex = 15
+        Me.stock_tienda.Width = 83
+        '
+        'transito_tienda
+        '
+        Me.transito_tienda.Caption = "Transito Tienda"
+        Me.transito_tienda.FieldName = "transito_tienda"
+        Me.transito_tienda.Name = "transito_tienda"
+        Me.transito_tienda.Visible = True
+        Me.transito_tienda.VisibleIndex = 16
+        Me.transito_tienda.Width = 98
+        '
+        'soq
+        '
+        Me.soq.Caption = "SOQ"
+        Me.soq.FieldName = "soq"
+        Me.soq.Name = "soq"
+        Me.soq.Visible = True
+        Me.soq.VisibleIndex = 17
+        '
+        'pedido
+        '
+        Me.pedido.Caption = "Pedido"
+        Me.pedido.FieldName = "pedido"
+        Me.pedido.Name = "pedido"
+        Me.pedido.Visible = True
+        Me.pedido.VisibleIndex = 18
+        '
+        'disponible_cd
+        '
+        Me.disponible_cd.Caption = "Disponible TORBETOR"
+        Me.disponible_cd.FieldName = "disponible_cd"
+        Me.disponible_cd.Name = "disponible_cd"
+        Me.disponible_cd.Visible = True
+        Me.disponible_cd.VisibleIndex = 19
+        Me.disponible_cd.Width = 104
+        '
+        'disponible_real
+        '
+        Me.disponible_real.Caption = "Disponible Real"
+        Me.disponible_real.FieldName = "disponible_real"
+        Me.disponible_real.Name = "disponible_real"
+        Me.disponible_real.Visible = True
+        Me.disponible_real.VisibleIndex = 20
+        Me.disponible_real.Width = 96
+        '
+        'prioridad
+        '
+        Me.prioridad.Caption = "Prioridad"
+        Me.prioridad.FieldName = "prioridad"
+        Me.prioridad.Name = "prioridad"
+        Me.prioridad.Visible = True
+        Me.prioridad.VisibleIndex = 21
+        '
+        'fecha_registro
+        '
+        Me.fecha_registro.Caption = "Fecha Registro"
+        Me.fecha_registro.FieldName = "fecha_registro"
+        Me.fecha_registro.Name = "fecha_registro"
+        Me.fecha_registro.Visible = True
+        Me.fecha_registro.VisibleIndex = 22
+        Me.fecha_registro.Width = 94
+        '
+        'XtraGridBlending1
+        '
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("Empty", 255)
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("FocusedRow", 20)
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("SelectedRow", 20)
+        Me.XtraGridBlending1.AlphaStyles.AddReplace("Row", 255)
+        Me.XtraGridBlending1.GridControl = Me.GridControl1
+        '
+        'parametro_minimo
+        '
+        Me.parametro_minimo.Caption = "Paràmetro Min."
+        Me.parametro_minimo.FieldName = "parametro_minimo"
+        Me.parametro_minimo.Name = "parametro_minimo"
+        Me.parametro_minimo.Visible = True
+        Me.parametro_minimo.VisibleIndex = 23
+        '
+        'Man_Reposiciones_SOQ
+        '
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 18.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.cmdSalir
+        Me.ClientSize = New System.Drawing.Size(1112, 754)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.cmdSalir)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.LookAndFeel.SkinName = "Blue"
+        Me.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+        Me.Name = "Man_Reposiciones_SOQ"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Cálculo SOQ"
+        CType(Me.check, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemCheckEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarAndDockingController1 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents Bar2 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnSalir As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnExportar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnNuevo As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnEditar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents cmdSalir As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnActualizar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents marcatienda As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents descripcionlocal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents check As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents XtraGridBlending1 As DevExpress.XtraGrid.Blending.XtraGridBlending
+    Friend WithEvents linea As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnAuditoria As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents idlocal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents codtienda As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents temporadasku As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents marcasku As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents coleccionsku As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents sku As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents descripcionsku As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents iop_units As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents outl_units As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents outline_maximo_un As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents stock_tienda As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents transito_tienda As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents soq As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents pedido As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents disponible_cd As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents disponible_real As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents prioridad As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents parametro_maximo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents categoria As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents fecha_registro As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents marcaproducto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents parametro_minimo As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,56 @@
+Partial Class MotorPromocionesEdit
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnDNIAgregar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDNISeleccionar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDNIExportar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDNIImportar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDNIEliminar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pageMarca As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents pageListaProductos As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents gcListaMarcas As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvListaMarcas As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn16 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn17 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents chkListaMarcaActivo As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents chkSucursalActivo As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents chkTemporadaActivo As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents gcListaProductos As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvListaProductos As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn18 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents chkListaProductosActivo As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents GridColumn19 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtCodigoProducto As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents GridColumn20 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnProductoSeleccionar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProductoExportar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProductoImportar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProductoEliminar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnProductoAgregar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents chkEstadoCat As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents EstadoLinea As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents chkEstadoLinea As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents EstadoCat As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents chkEstadoCategoria As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents chkActivo As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents pageListaNegra As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents gcListaNegraProductos As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvListaNegraProductos As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn21 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents chkListaNegraProductosActivo As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents GridColumn22 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents GridColumn23 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents btnMarcarTodosProdListaNegra As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnExportarProdListaNegra As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnImportarProdListaNegra As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnEliminarProdListaNegra As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnAgregarProdListaNegra As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents chkListaProductos As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents rbNegra As System.Windows.Forms.RadioButton
+End Class

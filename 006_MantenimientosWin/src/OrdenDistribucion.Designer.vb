@@ -1,0 +1,567 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class OrdenDistribucion
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(OrdenDistribucion))
+        Dim StyleFormatCondition1 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Me.colCodigoEstado = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.deFechaFin = New DevExpress.XtraEditors.DateEdit()
+        Me.deFechaInicio = New DevExpress.XtraEditors.DateEdit()
+        Me.btnBuscar = New DevExpress.XtraEditors.SimpleButton()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn2 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn3 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn4 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn5 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn7 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn8 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn9 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.chkLogistica = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.GridColumn10 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.chkTesoreria = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.txt = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
+        Me.Bar3 = New DevExpress.XtraBars.Bar()
+        Me.btnNuevo = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnEditar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnAnular = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnActualizar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnAuditoria = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController(Me.components)
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
+        Me.cboVendedor = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.deFechaFin.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaFin.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaInicio.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaInicio.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkLogistica, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkTesoreria, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txt, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'colCodigoEstado
+        '
+        Me.colCodigoEstado.Caption = "codigo_estado"
+        Me.colCodigoEstado.FieldName = "codigo_estado"
+        Me.colCodigoEstado.Name = "colCodigoEstado"
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupControl1.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Flat
+        Me.GroupControl1.Controls.Add(Me.LabelControl1)
+        Me.GroupControl1.Controls.Add(Me.cboVendedor)
+        Me.GroupControl1.Controls.Add(Me.LabelControl6)
+        Me.GroupControl1.Controls.Add(Me.LabelControl5)
+        Me.GroupControl1.Controls.Add(Me.deFechaFin)
+        Me.GroupControl1.Controls.Add(Me.deFechaInicio)
+        Me.GroupControl1.Controls.Add(Me.btnBuscar)
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 2)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.ShowCaption = False
+        Me.GroupControl1.Size = New System.Drawing.Size(772, 33)
+        Me.GroupControl1.TabIndex = 8
+        Me.GroupControl1.Text = "GroupControl1"
+        '
+        'LabelControl6
+        '
+        Me.LabelControl6.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl6.Location = New System.Drawing.Point(171, 9)
+        Me.LabelControl6.Margin = New System.Windows.Forms.Padding(2)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Size = New System.Drawing.Size(16, 15)
+        Me.LabelControl6.TabIndex = 229
+        Me.LabelControl6.Text = "Al :"
+        '
+        'LabelControl5
+        '
+        Me.LabelControl5.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl5.Location = New System.Drawing.Point(22, 9)
+        Me.LabelControl5.Margin = New System.Windows.Forms.Padding(2)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(25, 15)
+        Me.LabelControl5.TabIndex = 228
+        Me.LabelControl5.Text = "Del :"
+        '
+        'deFechaFin
+        '
+        Me.deFechaFin.EditValue = Nothing
+        Me.deFechaFin.EnterMoveNextControl = True
+        Me.deFechaFin.Location = New System.Drawing.Point(191, 6)
+        Me.deFechaFin.Margin = New System.Windows.Forms.Padding(2)
+        Me.deFechaFin.Name = "deFechaFin"
+        Me.deFechaFin.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.deFechaFin.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.deFechaFin.Properties.Appearance.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDown.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDownHeader.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDownHeader.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDownHeaderHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDownHeaderHighlight.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDownHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDownHighlight.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceFocused.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceFocused.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.deFechaFin.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.deFechaFin.Properties.LookAndFeel.SkinName = "Blue"
+        Me.deFechaFin.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.deFechaFin.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTimeAdvancingCaret
+        Me.deFechaFin.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[True]
+        Me.deFechaFin.Properties.VistaTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.deFechaFin.Size = New System.Drawing.Size(90, 21)
+        Me.deFechaFin.TabIndex = 2
+        '
+        'deFechaInicio
+        '
+        Me.deFechaInicio.EditValue = Nothing
+        Me.deFechaInicio.EnterMoveNextControl = True
+        Me.deFechaInicio.Location = New System.Drawing.Point(51, 6)
+        Me.deFechaInicio.Margin = New System.Windows.Forms.Padding(2)
+        Me.deFechaInicio.Name = "deFechaInicio"
+        Me.deFechaInicio.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.deFechaInicio.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.deFechaInicio.Properties.Appearance.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDown.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHeader.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHeader.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHeaderHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHeaderHighlight.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHighlight.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceFocused.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceFocused.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.deFechaInicio.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.deFechaInicio.Properties.LookAndFeel.SkinName = "Blue"
+        Me.deFechaInicio.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.deFechaInicio.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTimeAdvancingCaret
+        Me.deFechaInicio.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[True]
+        Me.deFechaInicio.Properties.VistaTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.deFechaInicio.Size = New System.Drawing.Size(90, 21)
+        Me.deFechaInicio.TabIndex = 1
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Appearance.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btnBuscar.Appearance.Options.UseFont = True
+        Me.btnBuscar.Image = CType(resources.GetObject("btnBuscar.Image"), System.Drawing.Image)
+        Me.btnBuscar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopLeft
+        Me.btnBuscar.Location = New System.Drawing.Point(695, 1)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(33, 30)
+        Me.btnBuscar.TabIndex = 3
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GridControl1.Location = New System.Drawing.Point(0, 34)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.chkLogistica, Me.txt, Me.chkTesoreria})
+        Me.GridControl1.Size = New System.Drawing.Size(770, 244)
+        Me.GridControl1.TabIndex = 9
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'GridView1
+        '
+        Me.GridView1.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.GridView1.Appearance.HeaderPanel.Options.UseFont = True
+        Me.GridView1.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.GridView1.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn1, Me.GridColumn2, Me.GridColumn3, Me.GridColumn4, Me.GridColumn5, Me.colCodigoEstado, Me.GridColumn7, Me.GridColumn8, Me.GridColumn9, Me.GridColumn10})
+        StyleFormatCondition1.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Strikeout)
+        StyleFormatCondition1.Appearance.Options.UseFont = True
+        StyleFormatCondition1.ApplyToRow = True
+        StyleFormatCondition1.Column = Me.colCodigoEstado
+        StyleFormatCondition1.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition1.Value1 = "05"
+        Me.GridView1.FormatConditions.AddRange(New DevExpress.XtraGrid.StyleFormatCondition() {StyleFormatCondition1})
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        Me.GridView1.OptionsBehavior.Editable = False
+        Me.GridView1.OptionsView.ColumnAutoWidth = False
+        Me.GridView1.OptionsView.ShowAutoFilterRow = True
+        Me.GridView1.OptionsView.ShowGroupPanel = False
+        '
+        'GridColumn1
+        '
+        Me.GridColumn1.Caption = "Documento"
+        Me.GridColumn1.FieldName = "documento"
+        Me.GridColumn1.Name = "GridColumn1"
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 0
+        Me.GridColumn1.Width = 95
+        '
+        'GridColumn2
+        '
+        Me.GridColumn2.Caption = "Fecha Emisón"
+        Me.GridColumn2.FieldName = "fecha_emision"
+        Me.GridColumn2.Name = "GridColumn2"
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 1
+        Me.GridColumn2.Width = 92
+        '
+        'GridColumn3
+        '
+        Me.GridColumn3.Caption = "Vendedor"
+        Me.GridColumn3.FieldName = "vendedor"
+        Me.GridColumn3.Name = "GridColumn3"
+        Me.GridColumn3.Visible = True
+        Me.GridColumn3.VisibleIndex = 2
+        Me.GridColumn3.Width = 132
+        '
+        'GridColumn4
+        '
+        Me.GridColumn4.Caption = "Estado"
+        Me.GridColumn4.FieldName = "estado"
+        Me.GridColumn4.Name = "GridColumn4"
+        Me.GridColumn4.Visible = True
+        Me.GridColumn4.VisibleIndex = 3
+        '
+        'GridColumn5
+        '
+        Me.GridColumn5.Caption = "Observación"
+        Me.GridColumn5.FieldName = "observaciones"
+        Me.GridColumn5.Name = "GridColumn5"
+        Me.GridColumn5.Visible = True
+        Me.GridColumn5.VisibleIndex = 4
+        Me.GridColumn5.Width = 161
+        '
+        'GridColumn7
+        '
+        Me.GridColumn7.Caption = "iddistribucion"
+        Me.GridColumn7.FieldName = "iddistribucion"
+        Me.GridColumn7.Name = "GridColumn7"
+        '
+        'GridColumn8
+        '
+        Me.GridColumn8.Caption = "idauditoria"
+        Me.GridColumn8.FieldName = "idauditoria"
+        Me.GridColumn8.Name = "GridColumn8"
+        '
+        'GridColumn9
+        '
+        Me.GridColumn9.Caption = "Cierre Logístico"
+        Me.GridColumn9.ColumnEdit = Me.chkLogistica
+        Me.GridColumn9.FieldName = "flag_logistica"
+        Me.GridColumn9.Name = "GridColumn9"
+        Me.GridColumn9.Visible = True
+        Me.GridColumn9.VisibleIndex = 5
+        '
+        'chkLogistica
+        '
+        Me.chkLogistica.AutoHeight = False
+        Me.chkLogistica.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.chkLogistica.Name = "chkLogistica"
+        Me.chkLogistica.NullStyle = DevExpress.XtraEditors.Controls.StyleIndeterminate.Unchecked
+        Me.chkLogistica.ValueChecked = "S"
+        Me.chkLogistica.ValueUnchecked = "N"
+        '
+        'GridColumn10
+        '
+        Me.GridColumn10.Caption = "Cierre Tesoreria"
+        Me.GridColumn10.ColumnEdit = Me.chkTesoreria
+        Me.GridColumn10.FieldName = "flag_tesoreria"
+        Me.GridColumn10.Name = "GridColumn10"
+        Me.GridColumn10.Visible = True
+        Me.GridColumn10.VisibleIndex = 6
+        '
+        'chkTesoreria
+        '
+        Me.chkTesoreria.AutoHeight = False
+        Me.chkTesoreria.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.chkTesoreria.Name = "chkTesoreria"
+        Me.chkTesoreria.NullStyle = DevExpress.XtraEditors.Controls.StyleIndeterminate.Unchecked
+        Me.chkTesoreria.ValueChecked = "S"
+        Me.chkTesoreria.ValueUnchecked = "N"
+        '
+        'txt
+        '
+        Me.txt.AutoHeight = False
+        Me.txt.Name = "txt"
+        '
+        'BarManager1
+        '
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar3})
+        Me.BarManager1.Controller = Me.BarAndDockingController1
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+        Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnActualizar, Me.btnSalir, Me.btnNuevo, Me.btnEditar, Me.btnAnular, Me.btnExportar, Me.btnAuditoria})
+        Me.BarManager1.MaxItemId = 7
+        Me.BarManager1.StatusBar = Me.Bar3
+        '
+        'Bar3
+        '
+        Me.Bar3.Appearance.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.Bar3.Appearance.Options.UseFont = True
+        Me.Bar3.BarName = "Status bar"
+        Me.Bar3.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.Bar3.DockCol = 0
+        Me.Bar3.DockRow = 0
+        Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnNuevo), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEditar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAnular, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExportar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnActualizar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAuditoria, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir)})
+        Me.Bar3.OptionsBar.AllowQuickCustomization = False
+        Me.Bar3.OptionsBar.DrawDragBorder = False
+        Me.Bar3.OptionsBar.UseWholeRow = True
+        Me.Bar3.Text = "Status bar"
+        '
+        'btnNuevo
+        '
+        Me.btnNuevo.Appearance.Font = New System.Drawing.Font("Arial", 9.7!)
+        Me.btnNuevo.Appearance.Options.UseFont = True
+        Me.btnNuevo.Caption = "Nuevo [F1]"
+        Me.btnNuevo.Id = 2
+        Me.btnNuevo.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F1)
+        Me.btnNuevo.LargeGlyph = Global.Mantenimientos.Win.My.Resources.Resources.add3
+        Me.btnNuevo.Name = "btnNuevo"
+        '
+        'btnEditar
+        '
+        Me.btnEditar.Appearance.Font = New System.Drawing.Font("Arial", 9.7!)
+        Me.btnEditar.Appearance.Options.UseFont = True
+        Me.btnEditar.Caption = "Editar [F2]"
+        Me.btnEditar.Id = 3
+        Me.btnEditar.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F2)
+        Me.btnEditar.LargeGlyph = Global.Mantenimientos.Win.My.Resources.Resources.edit
+        Me.btnEditar.Name = "btnEditar"
+        '
+        'btnAnular
+        '
+        Me.btnAnular.Appearance.Font = New System.Drawing.Font("Arial", 9.7!)
+        Me.btnAnular.Appearance.Options.UseFont = True
+        Me.btnAnular.Caption = "Anular [F3]"
+        Me.btnAnular.Id = 4
+        Me.btnAnular.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F3)
+        Me.btnAnular.LargeGlyph = Global.Mantenimientos.Win.My.Resources.Resources.block2
+        Me.btnAnular.Name = "btnAnular"
+        '
+        'btnExportar
+        '
+        Me.btnExportar.Appearance.Font = New System.Drawing.Font("Arial", 9.7!)
+        Me.btnExportar.Appearance.Options.UseFont = True
+        Me.btnExportar.Caption = "Exportar a Excel [F4]"
+        Me.btnExportar.Id = 5
+        Me.btnExportar.LargeGlyph = Global.Mantenimientos.Win.My.Resources.Resources.excel_24
+        Me.btnExportar.Name = "btnExportar"
+        '
+        'btnActualizar
+        '
+        Me.btnActualizar.Appearance.Font = New System.Drawing.Font("Arial", 9.7!)
+        Me.btnActualizar.Appearance.Options.UseFont = True
+        Me.btnActualizar.Caption = "Actualizar [F5]"
+        Me.btnActualizar.Id = 0
+        Me.btnActualizar.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F5)
+        Me.btnActualizar.LargeGlyph = Global.Mantenimientos.Win.My.Resources.Resources.refresh
+        Me.btnActualizar.Name = "btnActualizar"
+        '
+        'btnAuditoria
+        '
+        Me.btnAuditoria.Appearance.Font = New System.Drawing.Font("Arial", 9.7!)
+        Me.btnAuditoria.Appearance.Options.UseFont = True
+        Me.btnAuditoria.Caption = "Auditoria"
+        Me.btnAuditoria.Id = 6
+        Me.btnAuditoria.LargeGlyph = Global.Mantenimientos.Win.My.Resources.Resources.database_lock
+        Me.btnAuditoria.Name = "btnAuditoria"
+        '
+        'btnSalir
+        '
+        Me.btnSalir.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.btnSalir.Appearance.Font = New System.Drawing.Font("Arial", 9.7!)
+        Me.btnSalir.Appearance.Options.UseFont = True
+        Me.btnSalir.Caption = "Salir"
+        Me.btnSalir.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Right
+        Me.btnSalir.Id = 1
+        Me.btnSalir.LargeGlyph = Global.Mantenimientos.Win.My.Resources.Resources._next
+        Me.btnSalir.Name = "btnSalir"
+        '
+        'BarAndDockingController1
+        '
+        Me.BarAndDockingController1.LookAndFeel.SkinName = "Blue"
+        Me.BarAndDockingController1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.BarAndDockingController1.LookAndFeel.UseWindowsXPTheme = True
+        Me.BarAndDockingController1.PropertiesBar.AllowLinkLighting = False
+        '
+        'barDockControlTop
+        '
+        Me.barDockControlTop.CausesValidation = False
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlTop.Size = New System.Drawing.Size(770, 0)
+        '
+        'barDockControlBottom
+        '
+        Me.barDockControlBottom.CausesValidation = False
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 277)
+        Me.barDockControlBottom.Size = New System.Drawing.Size(770, 53)
+        '
+        'barDockControlLeft
+        '
+        Me.barDockControlLeft.CausesValidation = False
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 277)
+        '
+        'barDockControlRight
+        '
+        Me.barDockControlRight.CausesValidation = False
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Location = New System.Drawing.Point(770, 0)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 277)
+        '
+        'cboVendedor
+        '
+        Me.cboVendedor.Agregar = False
+        Me.cboVendedor.CargarTodo = False
+        Me.cboVendedor.Codigo = Nothing
+        Me.cboVendedor.Descripcion = Nothing
+        Me.cboVendedor.Editar = False
+        Me.cboVendedor.Filtro = Nothing
+        Me.cboVendedor.Flag_Masivo = False
+        Me.cboVendedor.Flag_Sede_Central = False
+        Me.cboVendedor.Fuente = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.cboVendedor.Location = New System.Drawing.Point(373, 6)
+        Me.cboVendedor.Modulo = TelviZo.BusinessEntities.General.eModulo.Ventas
+        Me.cboVendedor.Mostrar_Codigo = False
+        Me.cboVendedor.Name = "cboVendedor"
+        Me.cboVendedor.Siguiente_Control = True
+        Me.cboVendedor.Size = New System.Drawing.Size(300, 23)
+        Me.cboVendedor.TabIndex = 230
+        Me.cboVendedor.Tabla = Nothing
+        Me.cboVendedor.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Contacto
+        Me.cboVendedor.VerRegistro = False
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelControl1.Location = New System.Drawing.Point(311, 9)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(59, 15)
+        Me.LabelControl1.TabIndex = 231
+        Me.LabelControl1.Text = "Vendedor :"
+        '
+        'OrdenDistribucion
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(770, 330)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.LookAndFeel.SkinName = "Blue"
+        Me.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.Name = "OrdenDistribucion"
+        Me.Text = "Ordenes de Distribución"
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        Me.GroupControl1.PerformLayout()
+        CType(Me.deFechaFin.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaFin.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaInicio.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaInicio.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkLogistica, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkTesoreria, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txt, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deFechaFin As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents deFechaInicio As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents btnBuscar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnNuevo As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnEditar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnAnular As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnActualizar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnSalir As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BarAndDockingController1 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents colCodigoEstado As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents btnExportar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnAuditoria As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents GridColumn8 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents chkLogistica As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents chkTesoreria As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents txt As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboVendedor As Mantenimientos.Win.UC_Buscador_Nuevo
+End Class

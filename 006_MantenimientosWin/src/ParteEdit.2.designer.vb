@@ -1,0 +1,63 @@
+Partial Class ParteEdit
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents txtNumero_documento As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cboSeries As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTransportista As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSerie As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents busTransportista As UC_Buscador_Nuevo
+    Friend WithEvents rgTPersona As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents busAuxiliar As UC_Buscador_Nuevo
+    Friend WithEvents lblRazonSocial As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtObsxxx As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gbDatosAdicionales As System.Windows.Forms.GroupBox
+    Friend WithEvents cboVendedor As UC_Buscador_Nuevo
+    Friend WithEvents lblVendedor As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboGeneral As UC_Buscador_Nuevo
+    Friend WithEvents lblVarios As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gbReferencia As System.Windows.Forms.GroupBox
+    Friend WithEvents txtNumeroDocumentoFactura As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSerieDocumentoFactura As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents busDocumentoFactura As UC_Buscador_Nuevo
+    Friend WithEvents lbDocumentoFactura As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lbNumeroDocumentoFactura As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboObra As UC_Buscador_Nuevo
+    Friend WithEvents lblObra As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnImprimirDirecto As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnTransportista As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents colObservaciones As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtGlosaDetalle As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents colStockCajas As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colStoclBotellas As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtObs As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents cboSucursal As UC_Buscador_Nuevo
+    Friend WithEvents lblSucursal As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboAlmacenDestino As UC_Buscador_Nuevo
+    Friend WithEvents lblAlmacenDestino As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnImportar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnRecalcular As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents beProgreso As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemMarqueeProgressBar4 As DevExpress.XtraEditors.Repository.RepositoryItemMarqueeProgressBar
+    Friend WithEvents colCodigoDestino As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cboUsuarioReferencia As UC_Buscador_Nuevo
+    Friend WithEvents lblUsuarioReferencia As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbAlmacen As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cbMovimiento As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents colTotalDolares As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents cboUsuarioReferencia2 As UC_Buscador_Nuevo
+    Friend WithEvents lblUsuarioReferencia2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboEstablecimientos As UC_Buscador_Nuevo
+    Friend WithEvents lblEstablecimientos As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnVerKardex As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents colFrente As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents cbFrentes As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+
+End Class

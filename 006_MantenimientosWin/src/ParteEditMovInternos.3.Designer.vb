@@ -1,0 +1,4 @@
+Partial Class ParteEditMovInternos
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class PartesAlmacen
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,829 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PedidosComercial
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PedidosComercial))
+        Dim StyleFormatCondition1 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Dim StyleFormatCondition3 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Dim StyleFormatCondition2 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Dim StyleFormatCondition4 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Dim StyleFormatCondition5 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Dim StyleFormatCondition6 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Dim StyleFormatCondition7 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Dim StyleFormatCondition8 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Dim StyleFormatCondition9 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Dim StyleFormatCondition10 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Me.colCodigoEstado = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
+        Me.Bar3 = New DevExpress.XtraBars.Bar()
+        Me.btnNuevo = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnEditar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnAnular = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnEliminar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnActualizar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnEnvioAprobacion = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnClonar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnRetornarGenerado = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnAuditoria = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.beProgreso = New DevExpress.XtraBars.BarEditItem()
+        Me.RepositoryItemMarqueeProgressBar1 = New DevExpress.XtraEditors.Repository.RepositoryItemMarqueeProgressBar()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController(Me.components)
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.RepositoryItemTextEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.LabelControl20 = New DevExpress.XtraEditors.LabelControl()
+        Me.cbPedidoTipo = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.deFechaFin = New DevExpress.XtraEditors.DateEdit()
+        Me.deFechaInicio = New DevExpress.XtraEditors.DateEdit()
+        Me.btnBuscar = New DevExpress.XtraEditors.SimpleButton()
+        Me.gcPedidos = New DevExpress.XtraGrid.GridControl()
+        Me.gvPedidos = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridColumn11 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn2 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn3 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn4 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn5 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn6 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn7 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn8 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn9 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn18 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn10 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn12 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn13 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colOrdenCliente = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colLocal = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn16 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn14 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn15 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn17 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn19 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn20 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn21 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn23 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn22 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemMarqueeProgressBar1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemTextEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        CType(Me.cbPedidoTipo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaFin.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaFin.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaInicio.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.deFechaInicio.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gcPedidos, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gvPedidos, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'colCodigoEstado
+        '
+        Me.colCodigoEstado.Caption = "codigo_estado"
+        Me.colCodigoEstado.FieldName = "codigo_estado"
+        Me.colCodigoEstado.Name = "colCodigoEstado"
+        '
+        'BarManager1
+        '
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar3})
+        Me.BarManager1.Controller = Me.BarAndDockingController1
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+        Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnNuevo, Me.btnEditar, Me.btnEliminar, Me.btnSalir, Me.btnAuditoria, Me.btnActualizar, Me.beProgreso, Me.btnExportar, Me.btnAnular, Me.btnEnvioAprobacion, Me.btnClonar, Me.btnRetornarGenerado})
+        Me.BarManager1.MaxItemId = 16
+        Me.BarManager1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemTextEdit1, Me.RepositoryItemMarqueeProgressBar1})
+        Me.BarManager1.StatusBar = Me.Bar3
+        '
+        'Bar3
+        '
+        Me.Bar3.BarAppearance.Normal.Font = New System.Drawing.Font("Tahoma", 9.25!)
+        Me.Bar3.BarAppearance.Normal.Options.UseFont = True
+        Me.Bar3.BarName = "Status bar"
+        Me.Bar3.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.Bar3.DockCol = 0
+        Me.Bar3.DockRow = 0
+        Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnNuevo), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEditar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAnular, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEliminar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnActualizar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExportar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEnvioAprobacion), New DevExpress.XtraBars.LinkPersistInfo(Me.btnClonar, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRetornarGenerado, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAuditoria, True), New DevExpress.XtraBars.LinkPersistInfo(Me.beProgreso), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir)})
+        Me.Bar3.OptionsBar.AllowQuickCustomization = False
+        Me.Bar3.OptionsBar.DrawDragBorder = False
+        Me.Bar3.OptionsBar.UseWholeRow = True
+        Me.Bar3.Text = "Status bar"
+        '
+        'btnNuevo
+        '
+        Me.btnNuevo.Caption = "Nuevo [F1]"
+        Me.btnNuevo.Id = 0
+        Me.btnNuevo.LargeGlyph = My.Resources.Resources.accept1
+        Me.btnNuevo.Name = "btnNuevo"
+        '
+        'btnEditar
+        '
+        Me.btnEditar.Caption = "Editar [F2]"
+        Me.btnEditar.Id = 1
+        Me.btnEditar.LargeGlyph = My.Resources.Resources.edit
+        Me.btnEditar.Name = "btnEditar"
+        '
+        'btnAnular
+        '
+        Me.btnAnular.Caption = "Anular [F3]"
+        Me.btnAnular.Id = 10
+        Me.btnAnular.LargeGlyph = My.Resources.Resources.block2
+        Me.btnAnular.Name = "btnAnular"
+        '
+        'btnEliminar
+        '
+        Me.btnEliminar.Caption = "Eliminar [F4]"
+        Me.btnEliminar.Id = 2
+        Me.btnEliminar.LargeGlyph = My.Resources.Resources.delete1
+        Me.btnEliminar.Name = "btnEliminar"
+        Me.btnEliminar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'btnActualizar
+        '
+        Me.btnActualizar.Caption = "Actualizar [F5]"
+        Me.btnActualizar.Id = 5
+        Me.btnActualizar.LargeGlyph = My.Resources.Resources.refresh
+        Me.btnActualizar.Name = "btnActualizar"
+        '
+        'btnExportar
+        '
+        Me.btnExportar.Caption = "Exportar"
+        Me.btnExportar.Id = 9
+        Me.btnExportar.LargeGlyph = My.Resources.Resources.excel_24
+        Me.btnExportar.Name = "btnExportar"
+        '
+        'btnEnvioAprobacion
+        '
+        Me.btnEnvioAprobacion.Caption = "Envió Aprobación"
+        Me.btnEnvioAprobacion.Id = 11
+        Me.btnEnvioAprobacion.LargeGlyph = My.Resources.Resources.accept2
+        Me.btnEnvioAprobacion.Name = "btnEnvioAprobacion"
+        '
+        'btnClonar
+        '
+        Me.btnClonar.Caption = "Clonar"
+        Me.btnClonar.Enabled = False
+        Me.btnClonar.Id = 12
+        Me.btnClonar.LargeGlyph = My.Resources.Resources.add_pages
+        Me.btnClonar.Name = "btnClonar"
+        Me.btnClonar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        '
+        'btnRetornarGenerado
+        '
+        Me.btnRetornarGenerado.Caption = "Retor. a Activo"
+        Me.btnRetornarGenerado.Id = 13
+        Me.btnRetornarGenerado.LargeGlyph = My.Resources.Resources.page_warning
+        Me.btnRetornarGenerado.Name = "btnRetornarGenerado"
+        '
+        'btnAuditoria
+        '
+        Me.btnAuditoria.Caption = "Auditoria"
+        Me.btnAuditoria.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Right
+        Me.btnAuditoria.Id = 4
+        Me.btnAuditoria.LargeGlyph = My.Resources.Resources.database_lock
+        Me.btnAuditoria.Name = "btnAuditoria"
+        '
+        'beProgreso
+        '
+        Me.beProgreso.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.beProgreso.Caption = "BarEditItem1"
+        Me.beProgreso.Edit = Me.RepositoryItemMarqueeProgressBar1
+        Me.beProgreso.Id = 8
+        Me.beProgreso.Name = "beProgreso"
+        Me.beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        Me.beProgreso.Width = 100
+        '
+        'RepositoryItemMarqueeProgressBar1
+        '
+        Me.RepositoryItemMarqueeProgressBar1.Name = "RepositoryItemMarqueeProgressBar1"
+        '
+        'btnSalir
+        '
+        Me.btnSalir.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.btnSalir.Caption = "Salir"
+        Me.btnSalir.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Right
+        Me.btnSalir.Id = 3
+        Me.btnSalir.LargeGlyph = My.Resources.Resources._next
+        Me.btnSalir.Name = "btnSalir"
+        '
+        'BarAndDockingController1
+        '
+        Me.BarAndDockingController1.LookAndFeel.SkinName = "Blue"
+        Me.BarAndDockingController1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.BarAndDockingController1.PropertiesBar.AllowLinkLighting = False
+        Me.BarAndDockingController1.PropertiesBar.DefaultGlyphSize = New System.Drawing.Size(16, 16)
+        Me.BarAndDockingController1.PropertiesBar.DefaultLargeGlyphSize = New System.Drawing.Size(32, 32)
+        '
+        'barDockControlTop
+        '
+        Me.barDockControlTop.CausesValidation = False
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlTop.Size = New System.Drawing.Size(1302, 0)
+        '
+        'barDockControlBottom
+        '
+        Me.barDockControlBottom.CausesValidation = False
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 258)
+        Me.barDockControlBottom.Size = New System.Drawing.Size(1302, 51)
+        '
+        'barDockControlLeft
+        '
+        Me.barDockControlLeft.CausesValidation = False
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 258)
+        '
+        'barDockControlRight
+        '
+        Me.barDockControlRight.CausesValidation = False
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Location = New System.Drawing.Point(1302, 0)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 258)
+        '
+        'RepositoryItemTextEdit1
+        '
+        Me.RepositoryItemTextEdit1.AutoHeight = False
+        Me.RepositoryItemTextEdit1.Name = "RepositoryItemTextEdit1"
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupControl1.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Flat
+        Me.GroupControl1.Controls.Add(Me.LabelControl20)
+        Me.GroupControl1.Controls.Add(Me.cbPedidoTipo)
+        Me.GroupControl1.Controls.Add(Me.LabelControl6)
+        Me.GroupControl1.Controls.Add(Me.LabelControl5)
+        Me.GroupControl1.Controls.Add(Me.deFechaFin)
+        Me.GroupControl1.Controls.Add(Me.deFechaInicio)
+        Me.GroupControl1.Controls.Add(Me.btnBuscar)
+        Me.GroupControl1.Location = New System.Drawing.Point(-1, -1)
+        Me.GroupControl1.LookAndFeel.SkinName = "Blue"
+        Me.GroupControl1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.ShowCaption = False
+        Me.GroupControl1.Size = New System.Drawing.Size(1303, 40)
+        Me.GroupControl1.TabIndex = 8
+        Me.GroupControl1.Text = "GroupControl1"
+        '
+        'LabelControl20
+        '
+        Me.LabelControl20.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl20.Location = New System.Drawing.Point(367, 11)
+        Me.LabelControl20.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
+        Me.LabelControl20.Name = "LabelControl20"
+        Me.LabelControl20.Size = New System.Drawing.Size(74, 16)
+        Me.LabelControl20.TabIndex = 2396
+        Me.LabelControl20.Text = "Tipo pedido :" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.LabelControl20.Visible = False
+        '
+        'cbPedidoTipo
+        '
+        Me.cbPedidoTipo.EnterMoveNextControl = True
+        Me.cbPedidoTipo.Location = New System.Drawing.Point(457, 8)
+        Me.cbPedidoTipo.Name = "cbPedidoTipo"
+        Me.cbPedidoTipo.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.cbPedidoTipo.Properties.Appearance.Options.UseFont = True
+        Me.cbPedidoTipo.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.cbPedidoTipo.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.cbPedidoTipo.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.cbPedidoTipo.Properties.AppearanceDropDown.Options.UseFont = True
+        Me.cbPedidoTipo.Properties.AppearanceDropDownHeader.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.cbPedidoTipo.Properties.AppearanceDropDownHeader.Options.UseFont = True
+        Me.cbPedidoTipo.Properties.AppearanceFocused.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.cbPedidoTipo.Properties.AppearanceFocused.Options.UseFont = True
+        Me.cbPedidoTipo.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.cbPedidoTipo.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.cbPedidoTipo.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
+        Me.cbPedidoTipo.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        Me.cbPedidoTipo.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.cbPedidoTipo.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("idpedido_tipo", "idpedido_tipo", 20, DevExpress.Utils.FormatType.None, "", False, DevExpress.Utils.HorzAlignment.[Default]), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("tipo", "tipo")})
+        Me.cbPedidoTipo.Properties.DisplayMember = "tipo"
+        Me.cbPedidoTipo.Properties.LookAndFeel.SkinName = "Black"
+        Me.cbPedidoTipo.Properties.NullText = ""
+        Me.cbPedidoTipo.Properties.ShowFooter = False
+        Me.cbPedidoTipo.Properties.ShowHeader = False
+        Me.cbPedidoTipo.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard
+        Me.cbPedidoTipo.Properties.ValueMember = "idpedido_tipo"
+        Me.cbPedidoTipo.Size = New System.Drawing.Size(255, 22)
+        Me.cbPedidoTipo.TabIndex = 2395
+        Me.cbPedidoTipo.Visible = False
+        '
+        'LabelControl6
+        '
+        Me.LabelControl6.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl6.Location = New System.Drawing.Point(163, 12)
+        Me.LabelControl6.Margin = New System.Windows.Forms.Padding(2)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Size = New System.Drawing.Size(16, 15)
+        Me.LabelControl6.TabIndex = 229
+        Me.LabelControl6.Text = "Al :"
+        '
+        'LabelControl5
+        '
+        Me.LabelControl5.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelControl5.Location = New System.Drawing.Point(14, 12)
+        Me.LabelControl5.Margin = New System.Windows.Forms.Padding(2)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(25, 15)
+        Me.LabelControl5.TabIndex = 228
+        Me.LabelControl5.Text = "Del :"
+        '
+        'deFechaFin
+        '
+        Me.deFechaFin.EditValue = Nothing
+        Me.deFechaFin.EnterMoveNextControl = True
+        Me.deFechaFin.Location = New System.Drawing.Point(183, 9)
+        Me.deFechaFin.Margin = New System.Windows.Forms.Padding(2)
+        Me.deFechaFin.Name = "deFechaFin"
+        Me.deFechaFin.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.deFechaFin.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.deFechaFin.Properties.Appearance.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDown.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDownHeader.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDownHeader.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDownHeaderHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDownHeaderHighlight.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceDropDownHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceDropDownHighlight.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceFocused.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceFocused.Options.UseFont = True
+        Me.deFechaFin.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaFin.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.deFechaFin.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.deFechaFin.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.deFechaFin.Properties.CalendarView = DevExpress.XtraEditors.Repository.CalendarView.Classic
+        Me.deFechaFin.Properties.LookAndFeel.SkinName = "Blue"
+        Me.deFechaFin.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.deFechaFin.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTimeAdvancingCaret
+        Me.deFechaFin.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[True]
+        Me.deFechaFin.Size = New System.Drawing.Size(90, 22)
+        Me.deFechaFin.TabIndex = 1
+        '
+        'deFechaInicio
+        '
+        Me.deFechaInicio.EditValue = Nothing
+        Me.deFechaInicio.EnterMoveNextControl = True
+        Me.deFechaInicio.Location = New System.Drawing.Point(43, 9)
+        Me.deFechaInicio.Margin = New System.Windows.Forms.Padding(2)
+        Me.deFechaInicio.Name = "deFechaInicio"
+        Me.deFechaInicio.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.[False]
+        Me.deFechaInicio.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.deFechaInicio.Properties.Appearance.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDown.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHeader.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHeader.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHeaderHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHeaderHighlight.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceDropDownHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceDropDownHighlight.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceFocused.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceFocused.Options.UseFont = True
+        Me.deFechaInicio.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.deFechaInicio.Properties.AppearanceReadOnly.Options.UseFont = True
+        Me.deFechaInicio.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.deFechaInicio.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton()})
+        Me.deFechaInicio.Properties.CalendarView = DevExpress.XtraEditors.Repository.CalendarView.Classic
+        Me.deFechaInicio.Properties.LookAndFeel.SkinName = "Blue"
+        Me.deFechaInicio.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.deFechaInicio.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTimeAdvancingCaret
+        Me.deFechaInicio.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[True]
+        Me.deFechaInicio.Size = New System.Drawing.Size(90, 22)
+        Me.deFechaInicio.TabIndex = 0
+        '
+        'btnBuscar
+        '
+        Me.btnBuscar.Appearance.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.btnBuscar.Appearance.Options.UseFont = True
+        Me.btnBuscar.Image = CType(resources.GetObject("btnBuscar.Image"), System.Drawing.Image)
+        Me.btnBuscar.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleLeft
+        Me.btnBuscar.Location = New System.Drawing.Point(297, 4)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(33, 29)
+        Me.btnBuscar.TabIndex = 2
+        '
+        'gcPedidos
+        '
+        Me.gcPedidos.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gcPedidos.Location = New System.Drawing.Point(0, 37)
+        Me.gcPedidos.LookAndFeel.SkinName = "Blue"
+        Me.gcPedidos.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.gcPedidos.MainView = Me.gvPedidos
+        Me.gcPedidos.MenuManager = Me.BarManager1
+        Me.gcPedidos.Name = "gcPedidos"
+        Me.gcPedidos.Size = New System.Drawing.Size(1302, 225)
+        Me.gcPedidos.TabIndex = 9
+        Me.gcPedidos.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.gvPedidos})
+        '
+        'gvPedidos
+        '
+        Me.gvPedidos.Appearance.FooterPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.gvPedidos.Appearance.FooterPanel.Options.UseFont = True
+        Me.gvPedidos.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.gvPedidos.Appearance.HeaderPanel.Options.UseFont = True
+        Me.gvPedidos.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.gvPedidos.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.gvPedidos.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn11, Me.GridColumn1, Me.GridColumn2, Me.GridColumn3, Me.GridColumn4, Me.GridColumn5, Me.GridColumn6, Me.GridColumn7, Me.GridColumn8, Me.GridColumn9, Me.GridColumn18, Me.GridColumn10, Me.GridColumn12, Me.GridColumn13, Me.colOrdenCliente, Me.colLocal, Me.GridColumn16, Me.GridColumn14, Me.colCodigoEstado, Me.GridColumn15, Me.GridColumn17, Me.GridColumn19, Me.GridColumn20, Me.GridColumn21, Me.GridColumn23, Me.GridColumn22})
+        StyleFormatCondition1.ApplyToRow = True
+        StyleFormatCondition1.Column = Me.colCodigoEstado
+        StyleFormatCondition1.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition1.Value1 = "03"
+        StyleFormatCondition3.ApplyToRow = True
+        StyleFormatCondition3.Column = Me.colCodigoEstado
+        StyleFormatCondition3.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition3.Value1 = "05"
+        StyleFormatCondition2.ApplyToRow = True
+        StyleFormatCondition2.Column = Me.colCodigoEstado
+        StyleFormatCondition2.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition2.Value1 = "10"
+        StyleFormatCondition4.ApplyToRow = True
+        StyleFormatCondition4.Column = Me.colCodigoEstado
+        StyleFormatCondition4.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition4.Value1 = "15"
+        StyleFormatCondition5.ApplyToRow = True
+        StyleFormatCondition5.Column = Me.colCodigoEstado
+        StyleFormatCondition5.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition5.Value1 = "25"
+        StyleFormatCondition6.ApplyToRow = True
+        StyleFormatCondition6.Column = Me.colCodigoEstado
+        StyleFormatCondition6.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition6.Value1 = "26"
+        StyleFormatCondition7.ApplyToRow = True
+        StyleFormatCondition7.Column = Me.colCodigoEstado
+        StyleFormatCondition7.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition7.Value1 = "29"
+        StyleFormatCondition8.ApplyToRow = True
+        StyleFormatCondition8.Column = Me.colCodigoEstado
+        StyleFormatCondition8.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition8.Value1 = "31"
+        StyleFormatCondition9.ApplyToRow = True
+        StyleFormatCondition9.Column = Me.colCodigoEstado
+        StyleFormatCondition9.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition9.Value1 = "32"
+        StyleFormatCondition10.ApplyToRow = True
+        StyleFormatCondition10.Column = Me.colCodigoEstado
+        StyleFormatCondition10.Condition = DevExpress.XtraGrid.FormatConditionEnum.Equal
+        StyleFormatCondition10.Value1 = "33"
+        Me.gvPedidos.FormatConditions.AddRange(New DevExpress.XtraGrid.StyleFormatCondition() {StyleFormatCondition1, StyleFormatCondition3, StyleFormatCondition2, StyleFormatCondition4, StyleFormatCondition5, StyleFormatCondition6, StyleFormatCondition7, StyleFormatCondition8, StyleFormatCondition9, StyleFormatCondition10})
+        Me.gvPedidos.GridControl = Me.gcPedidos
+        Me.gvPedidos.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, Nothing, Nothing, "")})
+        Me.gvPedidos.Name = "gvPedidos"
+        Me.gvPedidos.OptionsBehavior.Editable = False
+        Me.gvPedidos.OptionsMenu.EnableGroupPanelMenu = False
+        Me.gvPedidos.OptionsView.ColumnAutoWidth = False
+        Me.gvPedidos.OptionsView.ShowAutoFilterRow = True
+        Me.gvPedidos.OptionsView.ShowFooter = True
+        Me.gvPedidos.OptionsView.ShowGroupPanel = False
+        '
+        'GridColumn11
+        '
+        Me.GridColumn11.Caption = "Numero Identidad"
+        Me.GridColumn11.FieldName = "NUMERO_IDENTIDAD"
+        Me.GridColumn11.Name = "GridColumn11"
+        Me.GridColumn11.Visible = True
+        Me.GridColumn11.VisibleIndex = 0
+        Me.GridColumn11.Width = 112
+        '
+        'GridColumn1
+        '
+        Me.GridColumn1.Caption = "idpedido"
+        Me.GridColumn1.FieldName = "idpedido"
+        Me.GridColumn1.Name = "GridColumn1"
+        '
+        'GridColumn2
+        '
+        Me.GridColumn2.Caption = "Cliente"
+        Me.GridColumn2.FieldName = "persona"
+        Me.GridColumn2.Name = "GridColumn2"
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 3
+        '
+        'GridColumn3
+        '
+        Me.GridColumn3.Caption = "Moneda"
+        Me.GridColumn3.FieldName = "moneda"
+        Me.GridColumn3.Name = "GridColumn3"
+        Me.GridColumn3.Visible = True
+        Me.GridColumn3.VisibleIndex = 4
+        '
+        'GridColumn4
+        '
+        Me.GridColumn4.Caption = "Almacén"
+        Me.GridColumn4.FieldName = "almacen"
+        Me.GridColumn4.Name = "GridColumn4"
+        Me.GridColumn4.Visible = True
+        Me.GridColumn4.VisibleIndex = 5
+        '
+        'GridColumn5
+        '
+        Me.GridColumn5.Caption = "Forma Pago"
+        Me.GridColumn5.FieldName = "forma_pago"
+        Me.GridColumn5.Name = "GridColumn5"
+        Me.GridColumn5.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "idpedido", "Total de registros: {0: #,#0}")})
+        Me.GridColumn5.Visible = True
+        Me.GridColumn5.VisibleIndex = 6
+        Me.GridColumn5.Width = 120
+        '
+        'GridColumn6
+        '
+        Me.GridColumn6.Caption = "Importe Neto"
+        Me.GridColumn6.DisplayFormat.FormatString = "#,0.00######"
+        Me.GridColumn6.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn6.FieldName = "importe_neto"
+        Me.GridColumn6.Name = "GridColumn6"
+        Me.GridColumn6.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "importe_neto", "{0: #,#0.00}")})
+        Me.GridColumn6.Visible = True
+        Me.GridColumn6.VisibleIndex = 8
+        Me.GridColumn6.Width = 86
+        '
+        'GridColumn7
+        '
+        Me.GridColumn7.Caption = "Importe Dscto"
+        Me.GridColumn7.DisplayFormat.FormatString = "#,0.00######"
+        Me.GridColumn7.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn7.FieldName = "importe_descuento"
+        Me.GridColumn7.Name = "GridColumn7"
+        Me.GridColumn7.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "importe_descuento", "{0: #,#0.00}")})
+        Me.GridColumn7.Width = 92
+        '
+        'GridColumn8
+        '
+        Me.GridColumn8.Caption = "Importe Impuesto"
+        Me.GridColumn8.DisplayFormat.FormatString = "#,0.00######"
+        Me.GridColumn8.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn8.FieldName = "importe_impuesto"
+        Me.GridColumn8.Name = "GridColumn8"
+        Me.GridColumn8.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "importe_impuesto", "{0: #,#0.00}")})
+        Me.GridColumn8.Visible = True
+        Me.GridColumn8.VisibleIndex = 9
+        Me.GridColumn8.Width = 115
+        '
+        'GridColumn9
+        '
+        Me.GridColumn9.Caption = "Importe Total"
+        Me.GridColumn9.DisplayFormat.FormatString = "#,0.00"
+        Me.GridColumn9.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn9.FieldName = "importe_total"
+        Me.GridColumn9.Name = "GridColumn9"
+        Me.GridColumn9.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "importe_total", "{0: #,#0.00}")})
+        Me.GridColumn9.Visible = True
+        Me.GridColumn9.VisibleIndex = 10
+        Me.GridColumn9.Width = 89
+        '
+        'GridColumn18
+        '
+        Me.GridColumn18.Caption = "Id Order"
+        Me.GridColumn18.FieldName = "IDORDER"
+        Me.GridColumn18.Name = "GridColumn18"
+        Me.GridColumn18.Visible = True
+        Me.GridColumn18.VisibleIndex = 11
+        Me.GridColumn18.Width = 83
+        '
+        'GridColumn10
+        '
+        Me.GridColumn10.Caption = "Estado"
+        Me.GridColumn10.FieldName = "estado"
+        Me.GridColumn10.Name = "GridColumn10"
+        Me.GridColumn10.Visible = True
+        Me.GridColumn10.VisibleIndex = 12
+        '
+        'GridColumn12
+        '
+        Me.GridColumn12.Caption = "idauditoria"
+        Me.GridColumn12.FieldName = "idauditoria"
+        Me.GridColumn12.Name = "GridColumn12"
+        '
+        'GridColumn13
+        '
+        Me.GridColumn13.Caption = "Nro Pedido"
+        Me.GridColumn13.FieldName = "numero_pedido"
+        Me.GridColumn13.Name = "GridColumn13"
+        Me.GridColumn13.Visible = True
+        Me.GridColumn13.VisibleIndex = 1
+        '
+        'colOrdenCliente
+        '
+        Me.colOrdenCliente.Caption = "Nro Orden Cliente"
+        Me.colOrdenCliente.FieldName = "orden_cliente"
+        Me.colOrdenCliente.Name = "colOrdenCliente"
+        Me.colOrdenCliente.Width = 108
+        '
+        'colLocal
+        '
+        Me.colLocal.Caption = "Local Cliente"
+        Me.colLocal.FieldName = "local"
+        Me.colLocal.Name = "colLocal"
+        Me.colLocal.Width = 81
+        '
+        'GridColumn16
+        '
+        Me.GridColumn16.Caption = "Cantidad"
+        Me.GridColumn16.DisplayFormat.FormatString = "#,0.00######"
+        Me.GridColumn16.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn16.FieldName = "cantidad"
+        Me.GridColumn16.Name = "GridColumn16"
+        Me.GridColumn16.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "cantidad", "{0: #,#0.00}")})
+        Me.GridColumn16.Visible = True
+        Me.GridColumn16.VisibleIndex = 7
+        '
+        'GridColumn14
+        '
+        Me.GridColumn14.Caption = "Descuento Importe"
+        Me.GridColumn14.FieldName = "descuento_importe"
+        Me.GridColumn14.Name = "GridColumn14"
+        Me.GridColumn14.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "descuento_importe", "{0: #,#0.00}")})
+        Me.GridColumn14.Width = 120
+        '
+        'GridColumn15
+        '
+        Me.GridColumn15.Caption = "Fecha Emisión"
+        Me.GridColumn15.FieldName = "fecha"
+        Me.GridColumn15.Name = "GridColumn15"
+        Me.GridColumn15.Visible = True
+        Me.GridColumn15.VisibleIndex = 2
+        Me.GridColumn15.Width = 89
+        '
+        'GridColumn17
+        '
+        Me.GridColumn17.Caption = "Observación"
+        Me.GridColumn17.FieldName = "comentario"
+        Me.GridColumn17.Name = "GridColumn17"
+        Me.GridColumn17.Visible = True
+        Me.GridColumn17.VisibleIndex = 13
+        Me.GridColumn17.Width = 80
+        '
+        'GridColumn19
+        '
+        Me.GridColumn19.Caption = "Id ECommerce"
+        Me.GridColumn19.FieldName = "IDECOMMERCE"
+        Me.GridColumn19.Name = "GridColumn19"
+        Me.GridColumn19.Width = 92
+        '
+        'GridColumn20
+        '
+        Me.GridColumn20.Caption = "Vendedor"
+        Me.GridColumn20.FieldName = "vendedor"
+        Me.GridColumn20.Name = "GridColumn20"
+        Me.GridColumn20.Visible = True
+        Me.GridColumn20.VisibleIndex = 14
+        '
+        'GridColumn21
+        '
+        Me.GridColumn21.Caption = "Zona"
+        Me.GridColumn21.FieldName = "zona"
+        Me.GridColumn21.Name = "GridColumn21"
+        Me.GridColumn21.Visible = True
+        Me.GridColumn21.VisibleIndex = 15
+        '
+        'GridColumn23
+        '
+        Me.GridColumn23.Caption = "Fecha Aprobación"
+        Me.GridColumn23.DisplayFormat.FormatString = "{dd/MM/yyyy hh:mm:ss}"
+        Me.GridColumn23.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GridColumn23.FieldName = "fecha_aprobacion"
+        Me.GridColumn23.Name = "GridColumn23"
+        Me.GridColumn23.Visible = True
+        Me.GridColumn23.VisibleIndex = 16
+        '
+        'GridColumn22
+        '
+        Me.GridColumn22.Caption = "Dirección Entrega"
+        Me.GridColumn22.FieldName = "direccion_entrega"
+        Me.GridColumn22.Name = "GridColumn22"
+        '
+        'BackgroundWorker1
+        '
+        '
+        'PedidosComercial
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1302, 309)
+        Me.Controls.Add(Me.gcPedidos)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.LookAndFeel.SkinName = "Blue"
+        Me.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.Name = "PedidosComercial"
+        Me.Text = "Pedidos Comerciales"
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMarqueeProgressBar1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemTextEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        Me.GroupControl1.PerformLayout()
+        CType(Me.cbPedidoTipo.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaFin.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaFin.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaInicio.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.deFechaInicio.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gcPedidos, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvPedidos, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents btnNuevo As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnEditar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnEliminar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnSalir As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BarAndDockingController1 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents gcPedidos As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvPedidos As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents deFechaFin As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents deFechaInicio As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents btnBuscar As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnAuditoria As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn8 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn12 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn13 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnActualizar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents beProgreso As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemMarqueeProgressBar1 As DevExpress.XtraEditors.Repository.RepositoryItemMarqueeProgressBar
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents colOrdenCliente As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLocal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnExportar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents GridColumn16 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn14 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnAnular As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnEnvioAprobacion As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents colCodigoEstado As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn15 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn17 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnClonar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnRetornarGenerado As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn18 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn19 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cbPedidoTipo As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GridColumn20 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn21 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn22 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn23 As DevExpress.XtraGrid.Columns.GridColumn
+End Class

@@ -1,0 +1,6 @@
+Partial Class ProductoEdit_talraDor
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private WithEvents DigitalBackgroundLayerComponent1 As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class StockFecha
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

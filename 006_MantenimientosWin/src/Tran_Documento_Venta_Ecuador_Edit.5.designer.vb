@@ -1,0 +1,457 @@
+Partial Class Tran_Documento_Venta_Ecuador_Edit
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart5()
+        Dim SerializableAppearanceObject1 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject2 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        Dim SerializableAppearanceObject3 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
+        deFechaEntrega.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        deFechaEntrega.Properties.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.Appearance.Options.UseFont = True
+        deFechaEntrega.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Arial", 9.0!)
+        deFechaEntrega.Properties.AppearanceDisabled.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.AppearanceDisabled.Options.UseFont = True
+        deFechaEntrega.Properties.AppearanceDisabled.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.AppearanceDisabled.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.AppearanceDisabled.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.AppearanceDisabled.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Arial", 9.0!)
+        deFechaEntrega.Properties.AppearanceDropDown.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.AppearanceDropDown.Options.UseFont = True
+        deFechaEntrega.Properties.AppearanceDropDown.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.AppearanceDropDown.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.AppearanceDropDown.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.AppearanceDropDown.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.AppearanceDropDown.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.AppearanceDropDownHeader.Font = New System.Drawing.Font("Arial", 9.0!)
+        deFechaEntrega.Properties.AppearanceDropDownHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.AppearanceDropDownHeader.Options.UseFont = True
+        deFechaEntrega.Properties.AppearanceDropDownHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.AppearanceDropDownHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.AppearanceDropDownHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.AppearanceDropDownHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.AppearanceDropDownHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.AppearanceDropDownHeaderHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        deFechaEntrega.Properties.AppearanceDropDownHeaderHighlight.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.AppearanceDropDownHeaderHighlight.Options.UseFont = True
+        deFechaEntrega.Properties.AppearanceDropDownHeaderHighlight.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.AppearanceDropDownHeaderHighlight.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.AppearanceDropDownHeaderHighlight.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.AppearanceDropDownHeaderHighlight.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.AppearanceDropDownHeaderHighlight.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.AppearanceDropDownHighlight.Font = New System.Drawing.Font("Arial", 9.0!)
+        deFechaEntrega.Properties.AppearanceDropDownHighlight.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.AppearanceDropDownHighlight.Options.UseFont = True
+        deFechaEntrega.Properties.AppearanceDropDownHighlight.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.AppearanceDropDownHighlight.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.AppearanceDropDownHighlight.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.AppearanceDropDownHighlight.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.AppearanceDropDownHighlight.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.AppearanceFocused.Font = New System.Drawing.Font("Arial", 9.0!)
+        deFechaEntrega.Properties.AppearanceFocused.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.AppearanceFocused.Options.UseFont = True
+        deFechaEntrega.Properties.AppearanceFocused.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.AppearanceFocused.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.AppearanceFocused.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.AppearanceFocused.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.0!)
+        deFechaEntrega.Properties.AppearanceReadOnly.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.AppearanceReadOnly.Options.UseFont = True
+        deFechaEntrega.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.AppearanceReadOnly.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.AppearanceReadOnly.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.AppearanceReadOnly.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.AppearanceWeekNumber.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.AppearanceWeekNumber.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.AppearanceWeekNumber.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.AppearanceWeekNumber.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.AppearanceWeekNumber.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.AppearanceWeekNumber.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
+        SerializableAppearanceObject1.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo, "", -1, True, True, False, DevExpress.XtraEditors.ImageLocation.MiddleCenter, Nothing, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject1, "", Nothing, Nothing, True)})
+        deFechaEntrega.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        deFechaEntrega.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        deFechaEntrega.Properties.ExportMode = DevExpress.XtraEditors.Repository.ExportMode.Default
+        deFechaEntrega.Properties.LookAndFeel.SkinName = "Black"
+        deFechaEntrega.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        deFechaEntrega.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        deFechaEntrega.Properties.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.Default
+        deFechaEntrega.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTimeAdvancingCaret
+        deFechaEntrega.Properties.PopupResizeMode = DevExpress.XtraEditors.Controls.ResizeMode.Default
+        deFechaEntrega.Properties.ShowDropDown = DevExpress.XtraEditors.Controls.ShowDropDown.SingleClick
+        deFechaEntrega.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard
+        deFechaEntrega.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.True
+        deFechaEntrega.Properties.VistaEditTime = DevExpress.Utils.DefaultBoolean.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AccessibleRole = System.Windows.Forms.AccessibleRole.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AllowNullInput = DevExpress.Utils.DefaultBoolean.Default
+        deFechaEntrega.Properties.VistaTimeProperties.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.VistaTimeProperties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.VistaTimeProperties.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.VistaTimeProperties.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.VistaTimeProperties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.VistaTimeProperties.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceDisabled.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceDisabled.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceDisabled.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceDisabled.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceDisabled.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceFocused.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceFocused.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceFocused.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceFocused.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceFocused.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceReadOnly.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceReadOnly.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceReadOnly.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        deFechaEntrega.Properties.VistaTimeProperties.AppearanceReadOnly.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        deFechaEntrega.Properties.VistaTimeProperties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
+        SerializableAppearanceObject2.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        deFechaEntrega.Properties.VistaTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Delete, "", -1, True, True, False, DevExpress.XtraEditors.ImageLocation.MiddleCenter, Nothing, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject2, "", Nothing, Nothing, True)})
+        deFechaEntrega.Properties.VistaTimeProperties.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        deFechaEntrega.Properties.VistaTimeProperties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Buffered
+        deFechaEntrega.Properties.VistaTimeProperties.ExportMode = DevExpress.XtraEditors.Repository.ExportMode.Default
+        deFechaEntrega.Properties.VistaTimeProperties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        deFechaEntrega.Properties.VistaTimeProperties.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.Default
+        deFechaEntrega.Properties.VistaTimeProperties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTime
+        deFechaEntrega.Properties.VistaTimeProperties.SpinStyle = DevExpress.XtraEditors.Controls.SpinStyles.Vertical
+        deFechaEntrega.Properties.VistaTimeProperties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard
+        deFechaEntrega.Properties.WeekNumberRule = DevExpress.XtraEditors.Controls.WeekNumberRule.Default
+        deFechaEntrega.Size = New System.Drawing.Size(90, 21)
+        deFechaEntrega.TabIndex = 5
+        deFechaEntrega.ToolTipIconType = DevExpress.Utils.ToolTipIconType.Information
+
+        busDocumento.Agregar = False
+        busDocumento.Appearance.GradientMode = Drawing2D.LinearGradientMode.Horizontal
+        busDocumento.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        busDocumento.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        busDocumento.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        busDocumento.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        busDocumento.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        busDocumento.CargarTodo = True
+        busDocumento.Codigo = Nothing
+        busDocumento.Descripcion = Nothing
+        busDocumento.Editar = False
+        busDocumento.Filtro = Nothing
+        busDocumento.Flag_Masivo = False
+        busDocumento.Flag_Sede_Central = False
+        busDocumento.Fuente = New System.Drawing.Font("Arial", 9.75!)
+        busDocumento.Location = New System.Drawing.Point(97, 9)
+        busDocumento.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        busDocumento.Modulo = TelviZo.BusinessEntities.General.eModulo.Ventas
+        busDocumento.Mostrar_Codigo = False
+        busDocumento.Name = "busDocumento"
+        busDocumento.Siguiente_Control = True
+        busDocumento.Size = New System.Drawing.Size(252, 22)
+        busDocumento.TabIndex = 0
+        busDocumento.Tabla = Nothing
+        busDocumento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Documento_Venta
+        busDocumento.VerRegistro = False
+        '
+        'LabelControl8
+        '
+        LabelControl8.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        LabelControl8.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        LabelControl8.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        LabelControl8.Appearance.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
+        LabelControl8.Appearance.Options.UseFont = True
+        LabelControl8.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        LabelControl8.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        LabelControl8.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        LabelControl8.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        LabelControl8.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        LabelControl8.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Default
+        LabelControl8.ImageAlignToText = DevExpress.XtraEditors.ImageAlignToText.None
+        LabelControl8.LineLocation = DevExpress.XtraEditors.LineLocation.Default
+        LabelControl8.LineOrientation = DevExpress.XtraEditors.LabelLineOrientation.Default
+        LabelControl8.Location = New System.Drawing.Point(19, 12)
+        LabelControl8.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        LabelControl8.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        LabelControl8.Name = "LabelControl8"
+        LabelControl8.Size = New System.Drawing.Size(74, 16)
+        LabelControl8.TabIndex = 154
+        LabelControl8.Text = "Documento :"
+        LabelControl8.ToolTipIconType = DevExpress.Utils.ToolTipIconType.Information
+        '
+        'busCliente
+        '
+        busCliente.Agregar = False
+        busCliente.Appearance.GradientMode = Drawing2D.LinearGradientMode.Horizontal
+        busCliente.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        busCliente.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        busCliente.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        busCliente.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        busCliente.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        busCliente.CargarTodo = True
+        busCliente.Codigo = Nothing
+        busCliente.Descripcion = Nothing
+        busCliente.Editar = False
+        busCliente.Filtro = "a.tipo_persona=1"
+        busCliente.Flag_Masivo = False
+        busCliente.Flag_Sede_Central = False
+        busCliente.Fuente = New System.Drawing.Font("Arial", 9.75!)
+        busCliente.Location = New System.Drawing.Point(97, 37)
+        busCliente.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        busCliente.Modulo = TelviZo.BusinessEntities.General.eModulo.Ventas
+        busCliente.Mostrar_Codigo = False
+        busCliente.Name = "busCliente"
+        busCliente.Siguiente_Control = True
+        busCliente.Size = New System.Drawing.Size(391, 22)
+        busCliente.TabIndex = 3
+        busCliente.Tabla = Nothing
+        busCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Cliente
+        busCliente.VerRegistro = False
+        '
+        'LabelControl14
+        '
+        LabelControl14.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        LabelControl14.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        LabelControl14.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        LabelControl14.Appearance.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
+        LabelControl14.Appearance.Options.UseFont = True
+        LabelControl14.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        LabelControl14.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        LabelControl14.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        LabelControl14.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        LabelControl14.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        LabelControl14.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Default
+        LabelControl14.ImageAlignToText = DevExpress.XtraEditors.ImageAlignToText.None
+        LabelControl14.LineLocation = DevExpress.XtraEditors.LineLocation.Default
+        LabelControl14.LineOrientation = DevExpress.XtraEditors.LabelLineOrientation.Default
+        LabelControl14.Location = New System.Drawing.Point(45, 39)
+        LabelControl14.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        LabelControl14.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        LabelControl14.Name = "LabelControl14"
+        LabelControl14.Size = New System.Drawing.Size(48, 16)
+        LabelControl14.TabIndex = 160
+        LabelControl14.Text = "Cliente :"
+        LabelControl14.ToolTipIconType = DevExpress.Utils.ToolTipIconType.Information
+        '
+        'cbMoneda
+        '
+        cbMoneda.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        cbMoneda.EnterMoveNextControl = True
+        cbMoneda.Location = New System.Drawing.Point(618, 63)
+        cbMoneda.Name = "cbMoneda"
+        cbMoneda.Properties.AccessibleRole = System.Windows.Forms.AccessibleRole.Default
+        cbMoneda.Properties.AllowNullInput = DevExpress.Utils.DefaultBoolean.Default
+        cbMoneda.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!)
+        cbMoneda.Properties.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        cbMoneda.Properties.Appearance.Options.UseFont = True
+        cbMoneda.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        cbMoneda.Properties.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        cbMoneda.Properties.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        cbMoneda.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        cbMoneda.Properties.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        cbMoneda.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Arial", 9.75!)
+        cbMoneda.Properties.AppearanceDisabled.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        cbMoneda.Properties.AppearanceDisabled.Options.UseFont = True
+        cbMoneda.Properties.AppearanceDisabled.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        cbMoneda.Properties.AppearanceDisabled.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        cbMoneda.Properties.AppearanceDisabled.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        cbMoneda.Properties.AppearanceDisabled.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        cbMoneda.Properties.AppearanceDisabled.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        cbMoneda.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Arial", 9.75!)
+        cbMoneda.Properties.AppearanceDropDown.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        cbMoneda.Properties.AppearanceDropDown.Options.UseFont = True
+        cbMoneda.Properties.AppearanceDropDown.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        cbMoneda.Properties.AppearanceDropDown.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        cbMoneda.Properties.AppearanceDropDown.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        cbMoneda.Properties.AppearanceDropDown.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        cbMoneda.Properties.AppearanceDropDown.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        cbMoneda.Properties.AppearanceDropDownHeader.Font = New System.Drawing.Font("Arial", 9.75!)
+        cbMoneda.Properties.AppearanceDropDownHeader.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        cbMoneda.Properties.AppearanceDropDownHeader.Options.UseFont = True
+        cbMoneda.Properties.AppearanceDropDownHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        cbMoneda.Properties.AppearanceDropDownHeader.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        cbMoneda.Properties.AppearanceDropDownHeader.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        cbMoneda.Properties.AppearanceDropDownHeader.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        cbMoneda.Properties.AppearanceDropDownHeader.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        cbMoneda.Properties.AppearanceFocused.Font = New System.Drawing.Font("Arial", 9.75!)
+        cbMoneda.Properties.AppearanceFocused.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        cbMoneda.Properties.AppearanceFocused.Options.UseFont = True
+        cbMoneda.Properties.AppearanceFocused.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        cbMoneda.Properties.AppearanceFocused.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        cbMoneda.Properties.AppearanceFocused.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        cbMoneda.Properties.AppearanceFocused.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        cbMoneda.Properties.AppearanceFocused.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        cbMoneda.Properties.AppearanceReadOnly.Font = New System.Drawing.Font("Arial", 9.75!)
+        cbMoneda.Properties.AppearanceReadOnly.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        cbMoneda.Properties.AppearanceReadOnly.Options.UseFont = True
+        cbMoneda.Properties.AppearanceReadOnly.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        cbMoneda.Properties.AppearanceReadOnly.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        cbMoneda.Properties.AppearanceReadOnly.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        cbMoneda.Properties.AppearanceReadOnly.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        cbMoneda.Properties.AppearanceReadOnly.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        cbMoneda.Properties.BestFitMode = DevExpress.XtraEditors.Controls.BestFitMode.BestFitResizePopup
+        cbMoneda.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
+        SerializableAppearanceObject3.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        cbMoneda.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo, "", -1, True, True, False, DevExpress.XtraEditors.ImageLocation.MiddleCenter, Nothing, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject3, "", Nothing, Nothing, True)})
+        cbMoneda.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        cbMoneda.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("codigo_moneda", "codigo_moneda", 20, DevExpress.Utils.FormatType.None, "", False, DevExpress.Utils.HorzAlignment.Default, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.Default), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("moneda", "moneda", 20, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.Default, DevExpress.Data.ColumnSortOrder.None, DevExpress.Utils.DefaultBoolean.Default)})
+        cbMoneda.Properties.DisplayMember = "moneda"
+        cbMoneda.Properties.EditValueChangedFiringMode = DevExpress.XtraEditors.Controls.EditValueChangedFiringMode.Default
+        cbMoneda.Properties.ExportMode = DevExpress.XtraEditors.Repository.ExportMode.Default
+        cbMoneda.Properties.HeaderClickMode = DevExpress.XtraEditors.Controls.HeaderClickMode.Default
+        cbMoneda.Properties.HighlightedItemStyle = DevExpress.XtraEditors.HighlightStyle.[Default]
+        cbMoneda.Properties.LookAndFeel.SkinName = "Black"
+        cbMoneda.Properties.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        cbMoneda.Properties.NullText = ""
+        cbMoneda.Properties.PopupResizeMode = DevExpress.XtraEditors.Controls.ResizeMode.Default
+        cbMoneda.Properties.SearchMode = DevExpress.XtraEditors.Controls.SearchMode.AutoFilter
+        cbMoneda.Properties.ShowDropDown = DevExpress.XtraEditors.Controls.ShowDropDown.SingleClick
+        cbMoneda.Properties.ShowFooter = False
+        cbMoneda.Properties.ShowHeader = False
+        cbMoneda.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.Standard
+        cbMoneda.Properties.ValueMember = "codigo_moneda"
+        cbMoneda.Size = New System.Drawing.Size(280, 22)
+        cbMoneda.TabIndex = 8
+        cbMoneda.ToolTipIconType = DevExpress.Utils.ToolTipIconType.Information
+        '
+        'LabelControl22
+        '
+        LabelControl22.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        LabelControl22.Appearance.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        LabelControl22.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        LabelControl22.Appearance.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
+        LabelControl22.Appearance.Options.UseFont = True
+        LabelControl22.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        LabelControl22.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        LabelControl22.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        LabelControl22.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        LabelControl22.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        LabelControl22.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Default
+        LabelControl22.ImageAlignToText = DevExpress.XtraEditors.ImageAlignToText.None
+        LabelControl22.LineLocation = DevExpress.XtraEditors.LineLocation.Default
+        LabelControl22.LineOrientation = DevExpress.XtraEditors.LabelLineOrientation.Default
+        LabelControl22.Location = New System.Drawing.Point(557, 66)
+        LabelControl22.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        LabelControl22.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        LabelControl22.Name = "LabelControl22"
+        LabelControl22.Size = New System.Drawing.Size(54, 16)
+        LabelControl22.TabIndex = 159
+        LabelControl22.Text = "Moneda :"
+        LabelControl22.ToolTipIconType = DevExpress.Utils.ToolTipIconType.Information
+        '
+        'BarDockControl1
+        '
+        BarDockControl1.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        BarDockControl1.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        BarDockControl1.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        BarDockControl1.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        BarDockControl1.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        BarDockControl1.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        BarDockControl1.Location = New System.Drawing.Point(0, 0)
+        BarDockControl1.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        BarDockControl1.Size = New System.Drawing.Size(0, 0)
+        '
+        'BarDockControl2
+        '
+        BarDockControl2.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        BarDockControl2.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        BarDockControl2.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        BarDockControl2.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        BarDockControl2.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        BarDockControl2.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        BarDockControl2.Location = New System.Drawing.Point(0, 0)
+        BarDockControl2.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        BarDockControl2.Size = New System.Drawing.Size(0, 0)
+        '
+        'GridControl1
+        '
+        GridControl1.AllowRestoreSelectionAndFocusedRow = DevExpress.Utils.DefaultBoolean.[Default]
+        GridControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        GridControl1.Cursor = System.Windows.Forms.Cursors.Hand
+        GridControl1.EmbeddedNavigator.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]
+        GridControl1.EmbeddedNavigator.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridControl1.EmbeddedNavigator.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        GridControl1.EmbeddedNavigator.Appearance.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        GridControl1.EmbeddedNavigator.Appearance.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        GridControl1.EmbeddedNavigator.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        GridControl1.EmbeddedNavigator.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        GridControl1.EmbeddedNavigator.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
+        GridControl1.EmbeddedNavigator.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        GridControl1.EmbeddedNavigator.TextLocation = DevExpress.XtraEditors.NavigatorButtonsTextLocation.End
+        GridControl1.EmbeddedNavigator.ToolTipIconType = DevExpress.Utils.ToolTipIconType.Information
+        GridControl1.Location = New System.Drawing.Point(0, 169)
+        GridControl1.LookAndFeel.SkinName = "Black"
+        GridControl1.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
+        GridControl1.LookAndFeel.UseDefaultLookAndFeel = False
+        GridControl1.MainView = GridView2
+        GridControl1.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        GridControl1.Name = "GridControl1"
+        GridControl1.Size = New System.Drawing.Size(910, 337)
+        GridControl1.TabIndex = 14
+        GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {GridView2})
+        '
+        'GridView2
+        '
+        GridView2.Appearance.ColumnFilterButton.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridView2.Appearance.ColumnFilterButton.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        GridView2.Appearance.ColumnFilterButton.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        GridView2.Appearance.ColumnFilterButton.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        GridView2.Appearance.ColumnFilterButton.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        GridView2.Appearance.ColumnFilterButton.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        GridView2.Appearance.ColumnFilterButtonActive.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridView2.Appearance.ColumnFilterButtonActive.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        GridView2.Appearance.ColumnFilterButtonActive.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        GridView2.Appearance.ColumnFilterButtonActive.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        GridView2.Appearance.ColumnFilterButtonActive.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        GridView2.Appearance.ColumnFilterButtonActive.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        GridView2.Appearance.CustomizationFormHint.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridView2.Appearance.CustomizationFormHint.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        GridView2.Appearance.CustomizationFormHint.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        GridView2.Appearance.CustomizationFormHint.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        GridView2.Appearance.CustomizationFormHint.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        GridView2.Appearance.CustomizationFormHint.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        GridView2.Appearance.DetailTip.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridView2.Appearance.DetailTip.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        GridView2.Appearance.DetailTip.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        GridView2.Appearance.DetailTip.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        GridView2.Appearance.DetailTip.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        GridView2.Appearance.DetailTip.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        GridView2.Appearance.Empty.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridView2.Appearance.Empty.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        GridView2.Appearance.Empty.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        GridView2.Appearance.Empty.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        GridView2.Appearance.Empty.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        GridView2.Appearance.Empty.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        GridView2.Appearance.EvenRow.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridView2.Appearance.EvenRow.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        GridView2.Appearance.EvenRow.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        GridView2.Appearance.EvenRow.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        GridView2.Appearance.EvenRow.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        GridView2.Appearance.EvenRow.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        GridView2.Appearance.FilterCloseButton.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridView2.Appearance.FilterCloseButton.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        GridView2.Appearance.FilterCloseButton.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        GridView2.Appearance.FilterCloseButton.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        GridView2.Appearance.FilterCloseButton.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        GridView2.Appearance.FilterCloseButton.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        GridView2.Appearance.FilterPanel.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridView2.Appearance.FilterPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        GridView2.Appearance.FilterPanel.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+        GridView2.Appearance.FilterPanel.TextOptions.Trimming = DevExpress.Utils.Trimming.Default
+        GridView2.Appearance.FilterPanel.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
+        GridView2.Appearance.FilterPanel.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
+        GridView2.Appearance.FixedLine.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Horizontal
+        GridView2.Appearance.FixedLine.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Default
+        GridView2.Appearance.FixedLine.TextOptions.HotkeyPrefix = DevExpress.Utils.HKeyPrefix.Default
+    End Sub
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class UC_Letras
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents popContainer1 As DevExpress.XtraEditors.PopupContainerControl
+    Friend WithEvents btn7 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn5 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn0 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn9 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btn8 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnQ As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnW As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnE As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnR As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnT As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnY As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnP As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnO As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnI As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnU As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnA As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnS As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnD As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnF As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnG As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnH As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnÑ As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnL As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnK As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnJ As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnZ As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnX As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnC As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnV As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnB As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnM As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnN As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnComa As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnGuion As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnEsc As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBack As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnEnt As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnEspace As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPunto As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnBorrar As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,297 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class importarVentas
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.gcPrincipal = New DevExpress.XtraGrid.GridControl()
+        Me.gvPrincipal = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.chkEstado = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.chkFlag = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.hiloDatos = New System.ComponentModel.BackgroundWorker()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
+        Me.Bar3 = New DevExpress.XtraBars.Bar()
+        Me.BarLargeButtonItem1 = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarLargeButtonItem3 = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarLargeButtonItem2 = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.beProgreso = New DevExpress.XtraBars.BarEditItem()
+        Me.RepositoryItemMarqueeProgressBar1 = New DevExpress.XtraEditors.Repository.RepositoryItemMarqueeProgressBar()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController(Me.components)
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.lblProgreso = New DevExpress.XtraEditors.LabelControl()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gcPrincipal, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gvPrincipal, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkEstado, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkFlag, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemMarqueeProgressBar1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupControl1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Location = New System.Drawing.Point(955, 436)
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.Size = New System.Drawing.Size(400, 200)
+        Me.GridControl1.TabIndex = 0
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'GridView1
+        '
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        '
+        'gcPrincipal
+        '
+        Me.gcPrincipal.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or (System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right)), System.Windows.Forms.AnchorStyles)
+        Me.gcPrincipal.Location = New System.Drawing.Point(0, 38)
+        Me.gcPrincipal.LookAndFeel.SkinName = "Blue"
+        Me.gcPrincipal.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.gcPrincipal.MainView = Me.gvPrincipal
+        Me.gcPrincipal.Name = "gcPrincipal"
+        Me.gcPrincipal.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.chkEstado, Me.chkFlag})
+        Me.gcPrincipal.Size = New System.Drawing.Size(505, 202)
+        Me.gcPrincipal.TabIndex = 1
+        Me.gcPrincipal.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.gvPrincipal})
+        '
+        'gvPrincipal
+        '
+        Me.gvPrincipal.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.gvPrincipal.Appearance.HeaderPanel.Options.UseFont = True
+        Me.gvPrincipal.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.gvPrincipal.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.gvPrincipal.GridControl = Me.gcPrincipal
+        Me.gvPrincipal.Name = "gvPrincipal"
+        Me.gvPrincipal.OptionsBehavior.Editable = False
+        Me.gvPrincipal.OptionsCustomization.AllowFilter = False
+        Me.gvPrincipal.OptionsMenu.EnableColumnMenu = False
+        Me.gvPrincipal.OptionsMenu.EnableFooterMenu = False
+        Me.gvPrincipal.OptionsMenu.EnableGroupPanelMenu = False
+        Me.gvPrincipal.OptionsView.ColumnAutoWidth = False
+        Me.gvPrincipal.OptionsView.ShowAutoFilterRow = True
+        Me.gvPrincipal.OptionsView.ShowGroupPanel = False
+        '
+        'chkEstado
+        '
+        Me.chkEstado.AutoHeight = False
+        Me.chkEstado.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.chkEstado.Name = "chkEstado"
+        Me.chkEstado.ValueChecked = "01"
+        Me.chkEstado.ValueUnchecked = "02"
+        '
+        'chkFlag
+        '
+        Me.chkFlag.AutoHeight = False
+        Me.chkFlag.CheckStyle = DevExpress.XtraEditors.Controls.CheckStyles.Standard
+        Me.chkFlag.Name = "chkFlag"
+        Me.chkFlag.ValueChecked = "S"
+        Me.chkFlag.ValueUnchecked = "N"
+        '
+        'BarManager1
+        '
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar3})
+        Me.BarManager1.Controller = Me.BarAndDockingController1
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+        Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnSalir, Me.beProgreso, Me.BarLargeButtonItem1, Me.BarLargeButtonItem2, Me.BarLargeButtonItem3})
+        Me.BarManager1.MaxItemId = 12
+        Me.BarManager1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemMarqueeProgressBar1})
+        Me.BarManager1.StatusBar = Me.Bar3
+        '
+        'Bar3
+        '
+        Me.Bar3.Appearance.Font = New System.Drawing.Font("Tahoma", 9.25!)
+        Me.Bar3.Appearance.Options.UseFont = True
+        Me.Bar3.BarName = "Status bar"
+        Me.Bar3.CanDockStyle = DevExpress.XtraBars.BarCanDockStyle.Bottom
+        Me.Bar3.DockCol = 0
+        Me.Bar3.DockRow = 0
+        Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
+        Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.BarLargeButtonItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.BarLargeButtonItem3, True), New DevExpress.XtraBars.LinkPersistInfo(Me.BarLargeButtonItem2, True), New DevExpress.XtraBars.LinkPersistInfo(Me.beProgreso), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir)})
+        Me.Bar3.OptionsBar.AllowQuickCustomization = False
+        Me.Bar3.OptionsBar.DrawDragBorder = False
+        Me.Bar3.OptionsBar.UseWholeRow = True
+        Me.Bar3.Text = "Status bar"
+        '
+        'BarLargeButtonItem1
+        '
+        Me.BarLargeButtonItem1.Caption = "Importar"
+        Me.BarLargeButtonItem1.Id = 9
+        Me.BarLargeButtonItem1.Name = "BarLargeButtonItem1"
+        '
+        'BarLargeButtonItem3
+        '
+        Me.BarLargeButtonItem3.Caption = "Relacionar Datos"
+        Me.BarLargeButtonItem3.Id = 11
+        Me.BarLargeButtonItem3.Name = "BarLargeButtonItem3"
+        '
+        'BarLargeButtonItem2
+        '
+        Me.BarLargeButtonItem2.Caption = "Procesar"
+        Me.BarLargeButtonItem2.Id = 10
+        Me.BarLargeButtonItem2.Name = "BarLargeButtonItem2"
+        '
+        'beProgreso
+        '
+        Me.beProgreso.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.beProgreso.Edit = Me.RepositoryItemMarqueeProgressBar1
+        Me.beProgreso.Id = 8
+        Me.beProgreso.Name = "beProgreso"
+        Me.beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        Me.beProgreso.Width = 100
+        '
+        'RepositoryItemMarqueeProgressBar1
+        '
+        Me.RepositoryItemMarqueeProgressBar1.Name = "RepositoryItemMarqueeProgressBar1"
+        '
+        'btnSalir
+        '
+        Me.btnSalir.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.btnSalir.Caption = "Salir"
+        Me.btnSalir.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Right
+        Me.btnSalir.Id = 7
+        Me.btnSalir.LargeGlyph = Global.Mantenimientos.Win.My.Resources.Resources._next
+        Me.btnSalir.Name = "btnSalir"
+        '
+        'BarAndDockingController1
+        '
+        Me.BarAndDockingController1.LookAndFeel.SkinName = "Blue"
+        Me.BarAndDockingController1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.BarAndDockingController1.PropertiesBar.AllowLinkLighting = False
+        '
+        'barDockControlTop
+        '
+        Me.barDockControlTop.CausesValidation = False
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlTop.Size = New System.Drawing.Size(505, 0)
+        '
+        'barDockControlBottom
+        '
+        Me.barDockControlBottom.CausesValidation = False
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Location = New System.Drawing.Point(0, 240)
+        Me.barDockControlBottom.Size = New System.Drawing.Size(505, 33)
+        '
+        'barDockControlLeft
+        '
+        Me.barDockControlLeft.CausesValidation = False
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Location = New System.Drawing.Point(0, 0)
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 240)
+        '
+        'barDockControlRight
+        '
+        Me.barDockControlRight.CausesValidation = False
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Location = New System.Drawing.Point(505, 0)
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 240)
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupControl1.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        Me.GroupControl1.Controls.Add(Me.lblProgreso)
+        Me.GroupControl1.Location = New System.Drawing.Point(-1, 0)
+        Me.GroupControl1.LookAndFeel.SkinName = "Blue"
+        Me.GroupControl1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.ShowCaption = False
+        Me.GroupControl1.Size = New System.Drawing.Size(507, 38)
+        Me.GroupControl1.TabIndex = 8
+        '
+        'lblProgreso
+        '
+        Me.lblProgreso.Appearance.Font = New System.Drawing.Font("Tahoma", 9.25!)
+        Me.lblProgreso.Location = New System.Drawing.Point(981, 12)
+        Me.lblProgreso.Name = "lblProgreso"
+        Me.lblProgreso.Size = New System.Drawing.Size(37, 14)
+        Me.lblProgreso.TabIndex = 230
+        Me.lblProgreso.Text = "100 %"
+        '
+        'importarVentas
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(505, 273)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.gcPrincipal)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.Name = "importarVentas"
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gcPrincipal, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvPrincipal, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkEstado, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkFlag, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemMarqueeProgressBar1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupControl1.ResumeLayout(False)
+        Me.GroupControl1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gcPrincipal As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvPrincipal As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents hiloDatos As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnSalir As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BarAndDockingController1 As DevExpress.XtraBars.BarAndDockingController
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents beProgreso As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemMarqueeProgressBar1 As DevExpress.XtraEditors.Repository.RepositoryItemMarqueeProgressBar
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblProgreso As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkEstado As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents chkFlag As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents BarLargeButtonItem1 As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BarLargeButtonItem2 As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BarLargeButtonItem3 As DevExpress.XtraBars.BarLargeButtonItem
+End Class

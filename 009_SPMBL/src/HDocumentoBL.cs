@@ -1,0 +1,42 @@
+using BRITELIX;
+using SPMDL;
+using System;
+using System.Collections.Generic;
+
+namespace SPMBL
+{
+    /// <summary>
+    /// Unlike the other classes, each method builds its own HDocumentoDL, so no data-layer state
+    /// carries over between calls.
+    /// </summary>
+    public class HDocumentoBL
+    {
+        public List<HDocumentoBE> fnGetHDocumento(HDocumentoBE oEntity)
+        {
+            // Read, save and delete construct the data layer with an empty string; only
+            // ActualizarArchivos passes a caller-supplied value.
+            HDocumentoDL oHDocumentoDL = new HDocumentoDL("");
+            return oHDocumentoDL.fnGetHDocumento(oEntity);
+        }
+
+        public List<HDocumentoBE> fnInsUpdHDocumento(HDocumentoBE oEntity)
+        {
+            HDocumentoDL oHDocumentoDL = new HDocumentoDL("");
+            return oHDocumentoDL.fnInsUpdHDocumento(oEntity);
+        }
+
+        public List<HDocumentoBE> fnDelHDocumento(HDocumentoBE oEntity)
+        {
+            HDocumentoDL oHDocumentoDL = new HDocumentoDL("");
+            return oHDocumentoDL.fnDelHDocumento(oEntity);
+        }
+
+        public Boolean ActualizarArchivos(HDocumentoBE oEntity)
+        {
+            // The connection string comes from the entity, so a null oEntity throws here before
+            // any data-layer call.
+            HDocumentoDL oHDocumentoDL = new HDocumentoDL(oEntity.Cadena); ;
+            return oHDocumentoDL.ActualizarArchivos(oEntity);
+        }
+    }
+}
