@@ -95,6 +95,45 @@ Public Class Documento_Caja_BE
         Public Property Porc_Descuento_Real As Decimal
         Public Property Glosa_Descuento As String
         Public Property Flag_Enviado As String
+        ' Campos que la venta rapida (DocumentoVenta_BE) usa
+        Public Property flag_consignacion As String
+        Public Property Costo_Movimiento As Decimal
+        Public Property Producto As String
+        Public Property flag_inafecto As String
+        Public Property Fecha As Date
+        Public Property flag_dscto_preferencial As String
+        Public Property idliquidacion As Integer
+        Public Property Costo_MovimientoD As Decimal
+        Public Property codigo_unimed_sunat As String
+        Public Property IMPORTE_ICBPER As Decimal
+        Public Property ImporteDscto As Decimal
+        Public Property IdMotor As Integer
+        Public Property IdMotor2 As Integer
+        Public Property Porcentaje_Descuento1 As Decimal
+        Public Property Porcentaje_Descuento2 As Decimal
+        Public Property ImporteDscto1 As Decimal
+        Public Property ImporteDscto2 As Decimal
+        Public Property Codigo_Moneda As String
+        Public Property Importe As Decimal
+        Public Property codigoGS1 As String
+        Public Property Codigo_UniMed As String
+        Public Property Costo_Unitario As Decimal
+        Public Property Costo_Unitariod As Decimal
+        Public Property Glosa As String
+        Public Property Precio_Publico As Decimal
+        Public Property Idmovimiento As Integer
+        Public Property Flag_Es_Padre As String
+        Public Property Codigo_Gift As Integer
+        Public Property idsucursal As Integer
+        Public Property DocRefer As String
+        Public Property Beneficiario As String
+        Public Property Factor As String
+        Public Property Codigo_Estado As String
+        Public Property flag_icbper As String
+        Public Property flag_donacion As String
+        Public Property Cuota As Integer
+        Public Property Tipo_Cambio As Decimal
+        Public Property Codigo_Forma_PagoVenta As String
     End Class
     ''' <summary>
     ''' Detalles has no initializer and the class has no constructor, so it stays Nothing until a
@@ -144,6 +183,27 @@ Public Class Documento_Caja_BE
         Public Property NC_Punto_Emision As Integer
         Public Property Gift_Fecha As Date
         Public Property Tarjeta_Cuotas As Integer
+        ' Campos que la venta rapida (DocumentoVenta_BE) usa
+        Public Property importe_mn As Decimal
+        Public Property importe_me As Decimal
+        Public Property Codigo_AP As String
+        Public Property Importe_Soles As Decimal
+        Public Property Glosa As String
+        Public Property idvale As Integer
+        Public Property Cuenta As String
+        Public Property Analitico_Contable As String
+        Public Property Codigo_Concepto As Integer
+        Public Property IdPersona As Integer
+        Public Property Partida As String
+        Public Property Centro_Costo As String
+        Public Property Fecha_Emision As Date
+        Public Property Tipo_Persona As Integer
+        Public Property Codigo_Documento As String
+        Public Property DH As String
+        Public Property Importe_Dolares As Decimal
+        Public Property Flag_Actualizado As String
+        Public Property Cuota As Integer
+        Public Property Importe As Decimal
     End Class
 
     Public Property Idvendedor As Integer

@@ -59,7 +59,7 @@ Module Abrir_Formulario
 
 
     Public Sub mostrarForm(ByVal nombreform As String, ByVal ID As String, ByVal Modulo As eModulo)
-        If Modulo = eModulo.Produccion Then
+        If Modulo = eModulo.Producción Then
 
         ElseIf Modulo = eModulo.Cliente Then
 

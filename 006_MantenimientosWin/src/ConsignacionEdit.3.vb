@@ -63,7 +63,7 @@ Partial Public Class ConsignacionEdit
                 End If
 
                 If IdordenDistribucion <> 0 Then
-                    busProyecto.TipoBusqueda = General.eBusqueda_Nuevo.OrdenDistribucion
+                    busProyecto.TipoBusqueda = General.eBusqueda_Nuevo.orden_distribucion
                     busProyecto.Codigo = IdordenDistribucion
                 End If
 
@@ -128,7 +128,7 @@ Partial Public Class ConsignacionEdit
 
             Case eCredencial.SysJalneLin
                 btnAgregarVarios.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                busProyecto.TipoBusqueda = General.eBusqueda_Nuevo.OrdenDistribucion
+                busProyecto.TipoBusqueda = General.eBusqueda_Nuevo.orden_distribucion
 
                 lbProyecto.Text = "Orden Dist. :"
                 busProyecto.Visible = True

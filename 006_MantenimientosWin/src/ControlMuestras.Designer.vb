@@ -310,7 +310,7 @@ Partial Class ControlMuestras
         Me.busCliente.Fuente = New System.Drawing.Font("Arial", 9.75!)
         Me.busCliente.Location = New System.Drawing.Point(67, 9)
         Me.busCliente.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.busCliente.Modulo = TelviZo.BusinessEntities.General.eModulo.Produccion
+        Me.busCliente.Modulo = TelviZo.BusinessEntities.General.eModulo.Producción
         Me.busCliente.Mostrar_Codigo = False
         Me.busCliente.Name = "busCliente"
         Me.busCliente.Siguiente_Control = True

@@ -340,7 +340,7 @@ Partial Class ExportacionEtiquetas
         Me.cboTipoPrecio.Size = New System.Drawing.Size(250, 22)
         Me.cboTipoPrecio.TabIndex = 242
         Me.cboTipoPrecio.Tabla = Nothing
-        Me.cboTipoPrecio.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.TipoPrecio
+        Me.cboTipoPrecio.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.tipo_precio
         Me.cboTipoPrecio.VerRegistro = False
         '
         'LabelControl3
@@ -388,7 +388,7 @@ Partial Class ExportacionEtiquetas
         Me.cboListaPrecios.Size = New System.Drawing.Size(249, 22)
         Me.cboListaPrecios.TabIndex = 241
         Me.cboListaPrecios.Tabla = Nothing
-        Me.cboListaPrecios.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.ListaPrecios
+        Me.cboListaPrecios.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.lista_precios
         Me.cboListaPrecios.VerRegistro = False
         '
         'btnBuscar

@@ -394,7 +394,7 @@ Partial Class FamiliaLineaCuentaEdit
         Me.cboCuentaCosto.Size = New System.Drawing.Size(347, 22)
         Me.cboCuentaCosto.TabIndex = 163
         Me.cboCuentaCosto.Tabla = Nothing
-        Me.cboCuentaCosto.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CuentaContable
+        Me.cboCuentaCosto.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Cuenta_Contable
         Me.cboCuentaCosto.VerRegistro = False
         '
         'cboCuentaGasto
@@ -416,7 +416,7 @@ Partial Class FamiliaLineaCuentaEdit
         Me.cboCuentaGasto.Size = New System.Drawing.Size(347, 22)
         Me.cboCuentaGasto.TabIndex = 162
         Me.cboCuentaGasto.Tabla = Nothing
-        Me.cboCuentaGasto.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CuentaContable
+        Me.cboCuentaGasto.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Cuenta_Contable
         Me.cboCuentaGasto.VerRegistro = False
         '
         'cboCuentaActivo
@@ -438,7 +438,7 @@ Partial Class FamiliaLineaCuentaEdit
         Me.cboCuentaActivo.Size = New System.Drawing.Size(347, 22)
         Me.cboCuentaActivo.TabIndex = 171
         Me.cboCuentaActivo.Tabla = Nothing
-        Me.cboCuentaActivo.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CuentaContable
+        Me.cboCuentaActivo.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Cuenta_Contable
         Me.cboCuentaActivo.VerRegistro = False
         '
         'cboCuentaCompra
@@ -460,7 +460,7 @@ Partial Class FamiliaLineaCuentaEdit
         Me.cboCuentaCompra.Size = New System.Drawing.Size(347, 22)
         Me.cboCuentaCompra.TabIndex = 170
         Me.cboCuentaCompra.Tabla = Nothing
-        Me.cboCuentaCompra.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CuentaContable
+        Me.cboCuentaCompra.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Cuenta_Contable
         Me.cboCuentaCompra.VerRegistro = False
         '
         'cboCuentaVenta
@@ -482,7 +482,7 @@ Partial Class FamiliaLineaCuentaEdit
         Me.cboCuentaVenta.Size = New System.Drawing.Size(347, 22)
         Me.cboCuentaVenta.TabIndex = 169
         Me.cboCuentaVenta.Tabla = Nothing
-        Me.cboCuentaVenta.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CuentaContable
+        Me.cboCuentaVenta.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Cuenta_Contable
         Me.cboCuentaVenta.VerRegistro = False
         '
         'FamiliaLineaCuentaEdit

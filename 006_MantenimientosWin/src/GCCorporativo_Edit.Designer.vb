@@ -386,7 +386,7 @@ Partial Class GCCorporativo_Edit
         Me.CCostos.Size = New System.Drawing.Size(350, 23)
         Me.CCostos.TabIndex = 5592
         Me.CCostos.Tabla = Nothing
-        Me.CCostos.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CentroCostos
+        Me.CCostos.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Centro_Costos
         Me.CCostos.VerRegistro = False
         '
         'DsDistribucion1

@@ -434,7 +434,7 @@ Partial Class ImpresionEtiquetas
         Me.cboTipoPrecio.Size = New System.Drawing.Size(250, 22)
         Me.cboTipoPrecio.TabIndex = 238
         Me.cboTipoPrecio.Tabla = Nothing
-        Me.cboTipoPrecio.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.TipoPrecio
+        Me.cboTipoPrecio.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.tipo_precio
         Me.cboTipoPrecio.VerRegistro = False
         '
         'cboListaPrecios
@@ -460,7 +460,7 @@ Partial Class ImpresionEtiquetas
         Me.cboListaPrecios.Size = New System.Drawing.Size(249, 22)
         Me.cboListaPrecios.TabIndex = 237
         Me.cboListaPrecios.Tabla = Nothing
-        Me.cboListaPrecios.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.ListaPrecios
+        Me.cboListaPrecios.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.lista_precios
         Me.cboListaPrecios.VerRegistro = False
         '
         'LabelControl3

@@ -119,7 +119,7 @@ Partial Public Class ImpresionEtiquetas
             ElseIf rgFiltro.SelectedIndex = 1 Then
                 TipoBusqueda = Definiciones.eTipoBusqueda.Descripcion
             ElseIf rgFiltro.SelectedIndex = 2 Then
-                TipoBusqueda = Definiciones.eTipoBusqueda.Codigo_Barra
+                TipoBusqueda = Definiciones.eTipoBusqueda.CodigoBarra
             ElseIf rgFiltro.SelectedIndex = 3 Then
                 TipoBusqueda = Definiciones.eTipoBusqueda.Cod_Rapido
             End If

@@ -360,7 +360,7 @@ Partial Public Class ImpresionEtiquetas
         If chkListaPreciosIntegrado.EditValue Then
             cboListaPrecios.TipoBusqueda = General.eBusqueda_Nuevo.ListaPreciosIntegrado
         Else
-            cboListaPrecios.TipoBusqueda = General.eBusqueda_Nuevo.ListaPrecios
+            cboListaPrecios.TipoBusqueda = General.eBusqueda_Nuevo.lista_precios
         End If
     End Sub
 

@@ -235,7 +235,7 @@ Partial Class IngresoProductos
         Me.busMovimiento.Fuente = New System.Drawing.Font("Tahoma", 8.25!)
         Me.busMovimiento.Location = New System.Drawing.Point(106, 41)
         Me.busMovimiento.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
-        Me.busMovimiento.Modulo = TelviZo.BusinessEntities.General.eModulo.PuntoVenta
+        Me.busMovimiento.Modulo = TelviZo.BusinessEntities.General.eModulo.Punto_Venta
         Me.busMovimiento.Mostrar_Codigo = False
         Me.busMovimiento.Name = "busMovimiento"
         Me.busMovimiento.Siguiente_Control = True
@@ -264,7 +264,7 @@ Partial Class IngresoProductos
         Me.busAlmacen.Fuente = New System.Drawing.Font("Tahoma", 8.25!)
         Me.busAlmacen.Location = New System.Drawing.Point(106, 12)
         Me.busAlmacen.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
-        Me.busAlmacen.Modulo = TelviZo.BusinessEntities.General.eModulo.PuntoVenta
+        Me.busAlmacen.Modulo = TelviZo.BusinessEntities.General.eModulo.Punto_Venta
         Me.busAlmacen.Mostrar_Codigo = False
         Me.busAlmacen.Name = "busAlmacen"
         Me.busAlmacen.Siguiente_Control = True

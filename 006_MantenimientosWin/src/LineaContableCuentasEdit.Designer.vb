@@ -350,7 +350,7 @@ Partial Class LineaContableCuentasEdit
         Me.cboPlanContable.Size = New System.Drawing.Size(346, 22)
         Me.cboPlanContable.TabIndex = 4
         Me.cboPlanContable.Tabla = Nothing
-        Me.cboPlanContable.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.PlanContable
+        Me.cboPlanContable.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Plan_Contable
         Me.cboPlanContable.VerRegistro = False
         '
         'LabelControl5

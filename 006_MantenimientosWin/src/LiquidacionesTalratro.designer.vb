@@ -189,7 +189,7 @@ Partial Class LiquidacionesTalratro
         Me.cboOrdenDistribucion.Size = New System.Drawing.Size(300, 23)
         Me.cboOrdenDistribucion.TabIndex = 1
         Me.cboOrdenDistribucion.Tabla = Nothing
-        Me.cboOrdenDistribucion.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.OrdenDistribucion
+        Me.cboOrdenDistribucion.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.orden_distribucion
         Me.cboOrdenDistribucion.VerRegistro = False
         '
         'LabelControl2
@@ -412,7 +412,7 @@ Partial Class LiquidacionesTalratro
         Me.UC_Buscador_Nuevo1.Size = New System.Drawing.Size(300, 23)
         Me.UC_Buscador_Nuevo1.TabIndex = 0
         Me.UC_Buscador_Nuevo1.Tabla = Nothing
-        Me.UC_Buscador_Nuevo1.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.OrdenDistribucion
+        Me.UC_Buscador_Nuevo1.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.orden_distribucion
         Me.UC_Buscador_Nuevo1.VerRegistro = False
         '
         'XtraTabControl1

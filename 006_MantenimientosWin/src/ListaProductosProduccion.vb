@@ -381,7 +381,7 @@ Public Class ListaProductosProduccion
             ElseIf rgFiltro.SelectedIndex = 1 Then
                 TipoBusqueda = Definiciones.eTipoBusqueda.Descripcion
             ElseIf rgFiltro.SelectedIndex = 2 Then
-                TipoBusqueda = Definiciones.eTipoBusqueda.codigo_compra
+                TipoBusqueda = Definiciones.eTipoBusqueda.CodigoCompra
             ElseIf rgFiltro.SelectedIndex = 3 Then
                 TipoBusqueda = Definiciones.eTipoBusqueda.codigo
             End If

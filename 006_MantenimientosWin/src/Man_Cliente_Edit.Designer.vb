@@ -1095,7 +1095,7 @@ Partial Class Man_Cliente_Edit
         Me.cboClienteCanalCliente.Size = New System.Drawing.Size(367, 22)
         Me.cboClienteCanalCliente.TabIndex = 14
         Me.cboClienteCanalCliente.Tabla = Nothing
-        Me.cboClienteCanalCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Cliente_Canal_Cliente
+        Me.cboClienteCanalCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.ClienteCanalCliente
         Me.cboClienteCanalCliente.VerRegistro = False
         '
         'chkNoMailing

@@ -30,7 +30,7 @@ Partial Public Class Man_Plantilla_Edit
             ' Parte_Trabajo_Cantidad and Parte_Diario_Cantidad_y_Precio all use
             ' Rpt_Parte_Cantidad. The stored type, not the class, tells them apart.
             Select Case Plantilla
-                Case ePlantilla.DocumentoVenta
+                Case ePlantilla.Documento_Venta
                     Rpt = New Reportes.Win.RptDocumentoVenta()
 
                 Case ePlantilla.retencion
@@ -62,14 +62,14 @@ Partial Public Class Man_Plantilla_Edit
                     Rpt = New Reportes.Win.RptOrdenCompra()
                 Case ePlantilla.Proforma
                     Rpt = New Reportes.Win.RptProforma()
-                Case ePlantilla.cuadroComparativo
+                Case ePlantilla.Cuadro_Comparativo
                     Rpt = New Reportes.Win.RptCuadroComparativo()
 
                 Case ePlantilla.DocumentoKardex
                     Rpt = New Reportes.Win.RptDocumentoVenta()
                 Case ePlantilla.Requerimiento_Kardex
                     Rpt = New Reportes.Win.Rpt_Requerimiento_Kardex()
-                Case ePlantilla.analisisVentas
+                Case ePlantilla.Análisis_Ventas
                     Rpt = New Reportes.Win.RPTAnalisisVentas()
 
                 Case ePlantilla.consumo_de_Partidas
@@ -154,7 +154,7 @@ Partial Public Class Man_Plantilla_Edit
             ' Sample data is bound after the layout is loaded so the designer can list fields.
             ' Where an empty typed DataTable is used, it supplies only the columns and no rows.
             Select Case Plantilla
-                Case ePlantilla.DocumentoVenta
+                Case ePlantilla.Documento_Venta
                     Rpt.DataSource = Rpt_Cuenta_Por_Cobrar_BL.Listar_Documento_Venta()
 
                 Case ePlantilla.retencion
@@ -190,7 +190,7 @@ Partial Public Class Man_Plantilla_Edit
                     Rpt.DataSource = Rpt_Logistica_BL.Listar_Orden_Compra()
                 Case ePlantilla.Proforma
                     Rpt.DataSource = Compra_Proforma_BL.preparaProformaImpresion()
-                Case ePlantilla.cuadroComparativo
+                Case ePlantilla.Cuadro_Comparativo
                     Rpt.DataSource = Rpt_Logistica_BL.cuadroComparativo()
 
                 Case ePlantilla.DocumentoKardex
@@ -199,7 +199,7 @@ Partial Public Class Man_Plantilla_Edit
                 Case ePlantilla.Requerimiento_Kardex
                     Rpt.DataSource = Rpt_Logistica_BL.Listar_Requerimiento_Kardex()
 
-                Case ePlantilla.analisisVentas
+                Case ePlantilla.Análisis_Ventas
                     Dim bl As New RPTComercial_BL
                     Rpt.DataSource = bl.analisisVentas()
 

@@ -1363,7 +1363,7 @@ Partial Class Man_Proyecto_Edit
         Me.busCentroCostos.Size = New System.Drawing.Size(424, 22)
         Me.busCentroCostos.TabIndex = 2
         Me.busCentroCostos.Tabla = Nothing
-        Me.busCentroCostos.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CentroCostos
+        Me.busCentroCostos.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Centro_Costos
         Me.busCentroCostos.VerRegistro = False
         '
         'LabelControl8

@@ -44,7 +44,7 @@ Public Class Man_Tipo_Localizacion_Edit
         ' item order here must match the indexes used in Inicio.
         RadioGroup1.Properties.Items.Item(0).Value = General.eNivelTipoLocalizacion.Raiz
         RadioGroup1.Properties.Items.Item(1).Value = General.eNivelTipoLocalizacion.Intermedio
-        RadioGroup1.Properties.Items.Item(2).Value = General.eNivelTipoLocalizacion.UltimoNivel
+        RadioGroup1.Properties.Items.Item(2).Value = General.eNivelTipoLocalizacion.Ultimo_Nivel
 
         Try
             ValidaUsuario()

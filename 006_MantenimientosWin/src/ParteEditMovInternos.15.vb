@@ -255,7 +255,7 @@ Partial Public Class ParteEditMovInternos
             '//Imprimiendo Rotulo
             CadenaTicket = ""
             ' The extra label block prints only for the TORVOVO credential.
-            If CredencialSistema = Definiciones.eCredencial.TORVOVO Then
+            If CredencialSistema = eCredencial.TORVOVO Then
 
                 ' No folder is given, so this file is created in the current working directory
                 ' rather than the temp path.

@@ -497,7 +497,7 @@ Public Class ParteSalida
                     btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.PARTE_SALIDA, Definiciones.eTipoAcceso.Editar_Registros) = True, 0, 1)
                     btnAnular.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.PARTE_SALIDA, Definiciones.eTipoAcceso.Anular) = True, 0, 1)
                     btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.PARTE_SALIDA, Definiciones.eTipoAcceso.Exportar_Datos) = True, 0, 1)
-                    btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.PARTE_SALIDA, Definiciones.eTipoAcceso.Ver_Auditoria) = True, 0, 1)
+                    btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.PARTE_SALIDA, Definiciones.eTipoAcceso.VerAuditoria) = True, 0, 1)
                     btnEliminar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.PARTE_SALIDA, Definiciones.eTipoAcceso.Eliminar) = True, 0, 1)
 
             End Select

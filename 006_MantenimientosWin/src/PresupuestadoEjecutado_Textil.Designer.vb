@@ -266,7 +266,7 @@ Partial Class PresupuestadoEjecutado_Textil
         Me.busProducto.Fuente = New System.Drawing.Font("Arial", 8.25!)
         Me.busProducto.Location = New System.Drawing.Point(418, 12)
         Me.busProducto.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.busProducto.Modulo = TelviZo.BusinessEntities.General.eModulo.Produccion
+        Me.busProducto.Modulo = TelviZo.BusinessEntities.General.eModulo.Producción
         Me.busProducto.Mostrar_Codigo = True
         Me.busProducto.Name = "busProducto"
         Me.busProducto.Siguiente_Control = True

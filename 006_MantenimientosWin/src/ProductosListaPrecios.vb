@@ -285,7 +285,7 @@ Public Class ProductosListaPrecios
             ElseIf rgFiltro.SelectedIndex = 1 Then
                 TipoBusqueda = eTipoBusqueda.Descripcion
             ElseIf rgFiltro.SelectedIndex = 2 Then
-                TipoBusqueda = eTipoBusqueda.CODIGO_COMPRA
+                TipoBusqueda = eTipoBusqueda.CodigoCompra
             ElseIf rgFiltro.SelectedIndex = 3 Then
                 TipoBusqueda = eTipoBusqueda.Codigo
             End If

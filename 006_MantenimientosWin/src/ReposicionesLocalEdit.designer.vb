@@ -891,7 +891,7 @@ Partial Class ReposicionesLocalEdit
         Me.cboPersona.Fuente = New System.Drawing.Font("Tahoma", 8.25!)
         Me.cboPersona.Location = New System.Drawing.Point(115, 124)
         Me.cboPersona.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.cboPersona.Modulo = TelviZo.BusinessEntities.General.eModulo.PuntoVenta
+        Me.cboPersona.Modulo = TelviZo.BusinessEntities.General.eModulo.Punto_Venta
         Me.cboPersona.Mostrar_Codigo = False
         Me.cboPersona.Name = "cboPersona"
         Me.cboPersona.Siguiente_Control = True

@@ -222,7 +222,7 @@ Partial Class ResumenCompras
         Me.cboProveedor.Flag_Sede_Central = False
         Me.cboProveedor.Fuente = New System.Drawing.Font("Tahoma", 8.25!)
         Me.cboProveedor.Location = New System.Drawing.Point(105, 50)
-        Me.cboProveedor.Modulo = TelviZo.BusinessEntities.General.eModulo.PUNTOVENTA
+        Me.cboProveedor.Modulo = TelviZo.BusinessEntities.General.eModulo.Punto_Venta
         Me.cboProveedor.Mostrar_Codigo = False
         Me.cboProveedor.Name = "cboProveedor"
         Me.cboProveedor.Siguiente_Control = True

@@ -962,7 +962,7 @@ Partial Class SolicitudProducto
         Me.cboCentroCosto.Size = New System.Drawing.Size(268, 22)
         Me.cboCentroCosto.TabIndex = 9
         Me.cboCentroCosto.Tabla = Nothing
-        Me.cboCentroCosto.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CentroCosto
+        Me.cboCentroCosto.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Centro_Costo
         Me.cboCentroCosto.VerRegistro = False
         '
         'cboPlanCuentas

@@ -498,7 +498,7 @@ Partial Class SucursalesEdit
         Me.cboTipoPrecio.Size = New System.Drawing.Size(132, 22)
         Me.cboTipoPrecio.TabIndex = 77
         Me.cboTipoPrecio.Tabla = Nothing
-        Me.cboTipoPrecio.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.TipoPrecio
+        Me.cboTipoPrecio.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.tipo_precio
         Me.cboTipoPrecio.VerRegistro = False
         '
         'cboListaPrecios
@@ -522,7 +522,7 @@ Partial Class SucursalesEdit
         Me.cboListaPrecios.Size = New System.Drawing.Size(248, 22)
         Me.cboListaPrecios.TabIndex = 75
         Me.cboListaPrecios.Tabla = Nothing
-        Me.cboListaPrecios.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.ListaPrecio
+        Me.cboListaPrecios.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Lista_Precio
         Me.cboListaPrecios.VerRegistro = False
         '
         'cboAlmacen
@@ -932,7 +932,7 @@ Partial Class SucursalesEdit
         Me.cboCentroCosto.Size = New System.Drawing.Size(299, 22)
         Me.cboCentroCosto.TabIndex = 52
         Me.cboCentroCosto.Tabla = Nothing
-        Me.cboCentroCosto.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CentroCosto
+        Me.cboCentroCosto.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Centro_Costo
         Me.cboCentroCosto.VerRegistro = False
         '
         'LabelControl7

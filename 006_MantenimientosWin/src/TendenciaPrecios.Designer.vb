@@ -239,7 +239,7 @@ Partial Class TendenciaPrecios
         Me.cboProductos.Size = New System.Drawing.Size(499, 22)
         Me.cboProductos.TabIndex = 230
         Me.cboProductos.Tabla = Nothing
-        Me.cboProductos.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.BuscarProducto
+        Me.cboProductos.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Buscar_Producto
         Me.cboProductos.VerRegistro = False
         '
         'LabelControl6

@@ -339,7 +339,7 @@ Partial Class TicketRecaudacionDatosTortevex
         Me.bus_vendedor.Fuente = New System.Drawing.Font("Tahoma", 7.8!)
         Me.bus_vendedor.Location = New System.Drawing.Point(148, 139)
         Me.bus_vendedor.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.bus_vendedor.Modulo = TelviZo.BusinessEntities.General.eModulo.Facturación
+        Me.bus_vendedor.Modulo = TelviZo.BusinessEntities.General.eModulo.Facturacion
         Me.bus_vendedor.Mostrar_Codigo = False
         Me.bus_vendedor.Name = "bus_vendedor"
         Me.bus_vendedor.Siguiente_Control = True
@@ -363,7 +363,7 @@ Partial Class TicketRecaudacionDatosTortevex
         Me.bus_cliente.Fuente = New System.Drawing.Font("Tahoma", 7.8!)
         Me.bus_cliente.Location = New System.Drawing.Point(148, 108)
         Me.bus_cliente.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.bus_cliente.Modulo = TelviZo.BusinessEntities.General.eModulo.Facturación
+        Me.bus_cliente.Modulo = TelviZo.BusinessEntities.General.eModulo.Facturacion
         Me.bus_cliente.Mostrar_Codigo = False
         Me.bus_cliente.Name = "bus_cliente"
         Me.bus_cliente.Siguiente_Control = True

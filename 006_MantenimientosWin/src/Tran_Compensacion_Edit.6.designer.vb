@@ -245,7 +245,7 @@ Partial Class Tran_Compensacion_Edit
         Me.busProyecto.Size = New System.Drawing.Size(250, 22)
         Me.busProyecto.TabIndex = 6
         Me.busProyecto.Tabla = Nothing
-        Me.busProyecto.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CentroCosto
+        Me.busProyecto.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Centro_Costo
         Me.busProyecto.VerRegistro = False
         Me.busProyecto.Visible = False
         Me.XtraGridBlending1.AlphaStyles.AddReplace("Empty", 255)

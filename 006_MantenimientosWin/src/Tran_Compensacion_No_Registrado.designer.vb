@@ -584,7 +584,7 @@ Partial Class Tran_Compensacion_No_Registrado
         Me.busCentroCostos.Size = New System.Drawing.Size(200, 22)
         Me.busCentroCostos.TabIndex = 5
         Me.busCentroCostos.Tabla = Nothing
-        Me.busCentroCostos.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CentroCosto
+        Me.busCentroCostos.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Centro_Costo
         Me.busCentroCostos.VerRegistro = False
         '
         'lbCC

@@ -102,7 +102,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion
             ' The index only picks the value 0 or 1, which become BarItemVisibility Always or
             ' Never. Editar checks for Always, so this also decides whether double-clicks can open
             ' a record.
-            btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.PROGRAMACION_DOCUMENTOS, eTipoAcceso.NuevoRegistro), 0, 1)
+            btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.PROGRAMACION_DOCUMENTOS, eTipoAcceso.Nuevo_Registro), 0, 1)
             btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.PROGRAMACION_DOCUMENTOS, eTipoAcceso.LecturaEscritura), 0, 1)
             btnAnular.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.PROGRAMACION_DOCUMENTOS, eTipoAcceso.AnularOrden), 0, 1)
             btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.PROGRAMACION_DOCUMENTOS, eTipoAcceso.Exportar), 0, 1)

@@ -406,7 +406,7 @@ Partial Class Tran_Documento_Venta
         Me.busDocumento.Size = New System.Drawing.Size(200, 22)
         Me.busDocumento.TabIndex = 230
         Me.busDocumento.Tabla = Nothing
-        Me.busDocumento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.DocumentoVenta
+        Me.busDocumento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Documento_Venta
         Me.busDocumento.VerRegistro = False
         '
         'LabelControl6

@@ -1606,7 +1606,7 @@ Partial Class Tran_Movimiento_Cuenta_Banco_No_Registrado
         Me.busAnexo.Size = New System.Drawing.Size(400, 22)
         Me.busAnexo.TabIndex = 12
         Me.busAnexo.Tabla = Nothing
-        Me.busAnexo.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Entidad_Financiera
+        Me.busAnexo.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.EntidadFinanciera
         Me.busAnexo.VerRegistro = False
         '
         'Tran_Movimiento_Cuenta_Banco_No_Registrado

@@ -1428,7 +1428,7 @@ Partial Class Tran_Orden_Compra_Mini_Edit
         Me.cboFormaPago.Size = New System.Drawing.Size(329, 22)
         Me.cboFormaPago.TabIndex = 2
         Me.cboFormaPago.Tabla = Nothing
-        Me.cboFormaPago.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.FormaPago
+        Me.cboFormaPago.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.forma_pago
         Me.cboFormaPago.VerRegistro = False
         '
         'lblInafecto

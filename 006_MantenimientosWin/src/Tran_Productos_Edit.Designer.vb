@@ -1132,7 +1132,7 @@ Partial Class Tran_Productos_Edit
         Me.cboPlanCuentas.Size = New System.Drawing.Size(220, 22)
         Me.cboPlanCuentas.TabIndex = 2
         Me.cboPlanCuentas.Tabla = Nothing
-        Me.cboPlanCuentas.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Plan_Cuentas
+        Me.cboPlanCuentas.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.PlanCuentas
         Me.cboPlanCuentas.VerRegistro = False
         Me.cboPlanCuentas.Visible = False
         '

@@ -461,7 +461,7 @@ Partial Class Tran_Requerimiento_Kardex_Edit_TRF
         Me.busAreaTrabajo.Size = New System.Drawing.Size(425, 24)
         Me.busAreaTrabajo.TabIndex = 4
         Me.busAreaTrabajo.Tabla = Nothing
-        Me.busAreaTrabajo.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.AreaTrabajo
+        Me.busAreaTrabajo.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Area_Trabajo
         Me.busAreaTrabajo.VerRegistro = False
         '
         'LabelControl8

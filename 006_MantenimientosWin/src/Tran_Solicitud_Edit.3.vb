@@ -73,7 +73,7 @@ Partial Public Class Tran_Solicitud_Edit
                 TB = Compra_Solicitud_BL.Listar_Todos_Detalles(_Id_Registro)
                 TB_Dist = Compra_Solicitud_BL.Listar_Todos_Detalles_Distribuciones(_Id_Registro, "")
                 If _Flag_Recepcion = False And BE.Flag_Aprobado = "S" And BE.Flag_Rechazado = "S" And BE.Flag_Recepcionado <> "S" And BE.Codigo_Estado <> "05" Then
-                    btnReEnviar.Visible = IIf(UsuarioBL.EsAccesible(General.ePrograma.MODULO_COMPRAS_SOLICITUD, Definiciones.eTipoAcceso.RE_ENVIAR), True, False)
+                    btnReEnviar.Visible = IIf(UsuarioBL.EsAccesible(General.ePrograma.MODULO_COMPRAS_SOLICITUD, Definiciones.eTipoAcceso.ReEnviar), True, False)
                     btnGrabar.Enabled = True
                     btnAgregar.Enabled = True
                     btnEditar.Enabled = True

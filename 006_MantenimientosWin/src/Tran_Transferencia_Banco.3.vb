@@ -19,7 +19,7 @@ Partial Public Class Tran_Transferencia_Banco
             btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Cuet_Transferencia_Banco, eTipoAcceso.Editar), 0, 1)
             btnEliminar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Cuet_Transferencia_Banco, eTipoAcceso.Eliminar), 0, 1)
             btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Cuet_Transferencia_Banco, eTipoAcceso.Exportar), 0, 1)
-            btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Cuet_Transferencia_Banco, eTipoAcceso.Ver_Auditoria), 0, 1)
+            btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Cuet_Transferencia_Banco, eTipoAcceso.VerAuditoria), 0, 1)
             btnCambiarPeriodo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Cuet_Transferencia_Banco, eTipoAcceso.CambiarPeriodo), 0, 1)
             ' For this credential the button stays hidden whatever the user's Contabilizar access
             ' is.

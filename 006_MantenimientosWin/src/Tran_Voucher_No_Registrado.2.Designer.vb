@@ -45,7 +45,7 @@ Partial Class Tran_Voucher_No_Registrado
         Me.busCentroCostos.Size = New System.Drawing.Size(200, 22)
         Me.busCentroCostos.TabIndex = 5
         Me.busCentroCostos.Tabla = Nothing
-        Me.busCentroCostos.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.CentroCostos
+        Me.busCentroCostos.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Centro_Costos
         Me.busCentroCostos.VerRegistro = False
         'lbCC
         Me.lbCC.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.[Default]

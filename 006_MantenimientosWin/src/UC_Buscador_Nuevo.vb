@@ -566,7 +566,7 @@ Public Class UC_Buscador_Nuevo
                             Else
                                 col.Visible = False
                             End If
-                        Case eBusqueda_Nuevo.CANAL_VENTA
+                        Case eBusqueda_Nuevo.CanalVenta
                             If col.FieldName = "ok" Or col.FieldName = "idcanal" Or col.FieldName = "canal" Or col.FieldName = "abreviado" Then
                                 col.Visible = True
                             Else
@@ -597,7 +597,7 @@ Public Class UC_Buscador_Nuevo
                             Else
                                 col.Visible = False
                             End If
-                        Case eBusqueda_Nuevo.PlanContable
+                        Case eBusqueda_Nuevo.Plan_Contable
                             If col.FieldName = "ok" Or col.FieldName = "idplancontable" Or col.FieldName = "anio" Then
                                 col.Visible = True
                             Else

@@ -171,7 +171,7 @@ Partial Public Class VentaRapidaRetailEC
                 btnCupon.Checked = False
                 btnEliminarCupon.Checked = False
                 lbGeneral.Text = "Vendedor: "
-                busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Buscar_Vendedor
+                busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.BuscarVendedor
                 busGeneral.Filtro = Nothing
                 busGeneral.Agregar = False
                 busGeneral.Editar = False

@@ -25,7 +25,7 @@ namespace Notificaciones
 
                 //Importante @ y comillas dobles para poner la contraseña
 
-                string conexion = @"Data Source=172.16.1.3;Initial Catalog=empresa_db;User Id=sa;Password=<password>;";
+                string conexion = System.Configuration.ConfigurationManager.AppSettings["Notificaciones_Conexion"] ?? @"Data Source=172.16.1.3;Initial Catalog=empresa_db;User Id=sa;Password=<password>;";
                 string consulta = @"select * from Notificaciones where estado=1 ";
 
                 //Se crea la conexion que necesitaremos para pasarsela a la instrucción SqlCommand
@@ -54,7 +54,7 @@ namespace Notificaciones
                 {
                     // celular is appended after "+51", so it must hold the number without country
                     // code; celular and apikey go into the URL unescaped.
-                    WebRequest request = WebRequest.Create("https://api.callmebot.com/whatsapp.php?phone=+51" + row["celular"].ToString() + "&text=" + Uri.EscapeDataString(text ?? "") + "&apikey=" + row["apikey"].ToString());
+                    WebRequest request = WebRequest.Create((System.Configuration.ConfigurationManager.AppSettings["WhatsApp_Api"] ?? "https://api.callmebot.com") + "/whatsapp.php?phone=+51" + row["celular"].ToString() + "&text=" + Uri.EscapeDataString(text ?? "") + "&apikey=" + row["apikey"].ToString());
                     WebResponse response = request.GetResponse();
                     // Closing each response frees the connection before the next request.
                     response.Close();

@@ -13,21 +13,21 @@ namespace SPMBL
     {
         public List<HDocumentoBE> fnGetHDocumento(HDocumentoBE oEntity)
         {
-            // Read, save and delete construct the data layer with an empty string; only
+            // Read, save and delete construct the data layer on the configured database; only
             // ActualizarArchivos passes a caller-supplied value.
-            HDocumentoDL oHDocumentoDL = new HDocumentoDL("");
+            HDocumentoDL oHDocumentoDL = new HDocumentoDL(Microsoft.Practices.EnterpriseLibrary.Data.DatabaseFactory.CreateDatabase().ConnectionString);
             return oHDocumentoDL.fnGetHDocumento(oEntity);
         }
 
         public List<HDocumentoBE> fnInsUpdHDocumento(HDocumentoBE oEntity)
         {
-            HDocumentoDL oHDocumentoDL = new HDocumentoDL("");
+            HDocumentoDL oHDocumentoDL = new HDocumentoDL(Microsoft.Practices.EnterpriseLibrary.Data.DatabaseFactory.CreateDatabase().ConnectionString);
             return oHDocumentoDL.fnInsUpdHDocumento(oEntity);
         }
 
         public List<HDocumentoBE> fnDelHDocumento(HDocumentoBE oEntity)
         {
-            HDocumentoDL oHDocumentoDL = new HDocumentoDL("");
+            HDocumentoDL oHDocumentoDL = new HDocumentoDL(Microsoft.Practices.EnterpriseLibrary.Data.DatabaseFactory.CreateDatabase().ConnectionString);
             return oHDocumentoDL.fnDelHDocumento(oEntity);
         }
 

@@ -66,12 +66,13 @@ namespace Microsoft.Practices.EnterpriseLibrary.Data
 
     public static class DatabaseFactory
     {
-        /// <summary>The default database: the first connection string of the configuration file
-        /// that is not the machine's own (LocalSqlServer).</summary>
+        /// <summary>The default database: the first connection string of the program's own
+        /// configuration file (those of machine.config are skipped).</summary>
         public static Database CreateDatabase()
         {
             foreach (ConnectionStringSettings settings in ConfigurationManager.ConnectionStrings)
-                if (settings.Name != "LocalSqlServer" && !string.IsNullOrEmpty(settings.ConnectionString))
+                if (settings.ElementInformation.Source != null && !settings.ElementInformation.Source.EndsWith("machine.config", StringComparison.OrdinalIgnoreCase)
+                    && !string.IsNullOrEmpty(settings.ConnectionString))
                     return new Sql.SqlDatabase(settings.ConnectionString);
             throw new ConfigurationErrorsException("No connection string is configured for the default database.");
         }

@@ -1,4 +1,5 @@
 using BRITELIX;
+using SOLLAZA;
 using SPMBL;
 using System;
 using System.Collections.Generic;

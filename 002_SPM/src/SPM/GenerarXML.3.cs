@@ -8,7 +8,7 @@ using ICSharpCode.SharpZipLib.Zip;
 
 namespace SPM
 {
-    public class GenerarXML
+    public partial class GenerarXML
     {
         /// <summary>
         /// Loads a signed invoice, receipt, credit note or debit note and builds its pipe-separated

@@ -1,0 +1,70 @@
+Imports System.Configuration
+Imports System.Reflection
+Imports DevExpress.XtraEditors
+Imports TelviZo.BusinessEntities
+Imports TelviZo.BusinessLogic
+
+''' <summary>
+''' Start of the program: takes the credential from the settings, loads the states and the user's
+''' accesses, and runs the main window.
+''' </summary>
+Public Module Inicio
+    <STAThread>
+    Public Sub Main()
+        Application.EnableVisualStyles()
+        Application.SetCompatibleTextRenderingDefault(False)
+        General.CredencialSistema = [Enum].Parse(GetType(General.eCredencial), ConfigurationManager.AppSettings("CredencialSistema"))
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        General.TB_Acceso = UsuarioBL.Listar_Accesos(ConfigurationManager.AppSettings("usuario_id"))
+        Application.Run(New Principal)
+    End Sub
+End Module
+
+''' <summary>
+''' Main MDI window. Its menu is the Menu table: rows with IdPadre 0 are the modules, the others open
+''' the screen named in Formulario as a child of this window.
+''' </summary>
+Public Class Principal
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents MenuPrincipal As New MenuStrip
+
+    Public Sub New()
+        Text = "TelviZo ERP"
+        IsMdiContainer = True
+        WindowState = FormWindowState.Maximized
+        MainMenuStrip = MenuPrincipal
+        Controls.Add(MenuPrincipal)
+        Dim opciones As List(Of Menu_BE) = Menu_BL.Listar()
+        For Each modulo As Menu_BE In opciones.Where(Function(m) m.IdPadre = 0)
+            Dim item As New ToolStripMenuItem(modulo.Menu)
+            For Each opcion As Menu_BE In opciones.Where(Function(m) m.IdPadre = modulo.IdMenu)
+                Dim hijo As New ToolStripMenuItem(opcion.Menu) With {.Tag = opcion}
+                AddHandler hijo.Click, Sub(s, e) Abrir(CType(CType(s, ToolStripMenuItem).Tag, Menu_BE))
+                item.DropDownItems.Add(hijo)
+            Next
+            MenuPrincipal.Items.Add(item)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Creates the screen named in the row's Formulario (through its Instance() where it has one),
+    ''' gives it the row's module when it serves several, and opens it through LlamarForm.
+    ''' Returns the screen, or Nothing when the program does not hold it.
+    ''' </summary>
+    Public Function Abrir(opcion As Menu_BE) As Form
+        Dim tipo As Type = GetType(Principal).Assembly.GetType("Mantenimientos.Win." & opcion.Formulario)
+        If tipo Is Nothing Then
+            XtraMessageBox.Show("La opción " & opcion.Menu & " no está disponible.", Text)
+            Return Nothing
+        End If
+        Dim instancia As MethodInfo = tipo.GetMethod("Instance", BindingFlags.Public Or BindingFlags.Static, Nothing, Type.EmptyTypes, Nothing)
+        Dim pantalla As Form = If(instancia Is Nothing, Activator.CreateInstance(tipo), instancia.Invoke(Nothing, Nothing))
+        Dim modulo As PropertyInfo = tipo.GetProperty("Idmodulo")
+        If modulo IsNot Nothing AndAlso modulo.CanWrite Then
+            modulo.SetValue(pantalla, If(modulo.PropertyType.IsEnum, [Enum].ToObject(modulo.PropertyType, opcion.IdModulo), CInt(opcion.IdModulo)))
+        End If
+        Abrir_Formulario.LlamarForm(pantalla, Me, False, Nothing)
+        Return pantalla
+    End Function
+End Class

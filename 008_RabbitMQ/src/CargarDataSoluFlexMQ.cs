@@ -1,0 +1,81 @@
+using System;
+using System.Collections.Generic;
+using System.Configuration;
+using System.Globalization;
+using Newtonsoft.Json.Linq;
+using TelviZo.BusinessEntities;
+using TelviZo.BusinessLogic;
+
+namespace RabbitMQ
+{
+    /// <summary>
+    /// Loads into this company's data what the trays took from QUEUE_MQ: a transfer guide with its stock
+    /// receipt (guias_slx / parte_entrada_slx, Kardex_BE as EnviarColaMQ.sendQueue sent them), and an
+    /// online store's order (eco_shopify.*.pedidos_down, the store's order JSON) as a Pedidos_BE.
+    /// </summary>
+    public class CargarDataSoluFlexMQ
+    {
+        public void CargarDataGuias(string guia, string parteEntrada)
+        {
+            if (Kardex_BL.Nuevo(Datos(guia).ToObject<Kardex_BE>(), Datos(parteEntrada).ToObject<Kardex_BE>(), null, null, null) <= 0)
+                throw new Exception("No se registró la guía");
+        }
+
+        public void CargarDataPedidosEC(string txt)
+        {
+            var o = JObject.Parse(txt.Replace("&nbsp;", " "));
+            var cliente = o["customer"] ?? new JObject();
+            var envio = o["shipping_address"] ?? new JObject();
+            decimal total = Num(o["total_price"]), impuesto = Num(o["total_tax"]);
+            var be = new Pedidos_BE
+            {
+                IDEMPRESA = Entero(ConfigurationManager.AppSettings["idempresa"]),
+                IDSUCURSAL = Entero(ConfigurationManager.AppSettings["idsucursal"]),
+                FECHA = (DateTime?)o["created_at"] ?? DateTime.Now,
+                IDORDER = (int?)o["order_number"] ?? 0,
+                ORDEN_CLIENTE = (string)o["name"],
+                CODIGO_MONEDA = (string)o["currency"] == "PEN" ? "01" : "02",
+                IMPORTE_TOTAL = total,
+                IMPORTE_IMPUESTO = impuesto,
+                IMPORTE_NETO = total - impuesto,
+                IMPORTE_DESCUENTO = Num(o["total_discounts"]),
+                COMENTARIO = (string)o["note"],
+                NOM_CONTACTO = ((string)cliente["first_name"] + " " + (string)cliente["last_name"]).Trim(),
+                EMAIL_CONTACTO = (string)o["email"] ?? (string)cliente["email"],
+                NRO_TELEFONO = (string)o["phone"] ?? (string)envio["phone"],
+                DIRECCION_ENTREGA = ((string)envio["address1"] + " " + (string)envio["city"]).Trim(),
+                PAYMENT_GATEWAY = (string)o["gateway"],
+                Detalles = new List<Pedidos_BE.DetalleBE>()
+            };
+            int secuencia = 0;
+            foreach (var l in o["line_items"] ?? new JArray())
+            {
+                decimal cantidad = Num(l["quantity"]), precio = Num(l["price"]), descuento = Num(l["total_discount"]);
+                be.Detalles.Add(new Pedidos_BE.DetalleBE
+                {
+                    SECUENCIA = ++secuencia,
+                    CODIGO_PRODUCTO = (string)l["sku"],
+                    PRODUCTO = (string)l["title"],
+                    CANTIDAD = cantidad,
+                    PRECIO_UNITARIO = precio,
+                    DESCUENTO = descuento,
+                    IMPORTE_TOTAL = cantidad * precio - descuento,
+                    IDEMPRESA = be.IDEMPRESA
+                });
+            }
+            if (!new Pedidos_BL().nuevo(be))
+                throw new Exception("No se registró el pedido " + be.ORDEN_CLIENTE);
+        }
+
+        /// <summary>The object sent: the "data" of sendQueue's header, or the whole text.</summary>
+        static JToken Datos(string txt)
+        {
+            var o = JObject.Parse(txt);
+            return o["data"] ?? o;
+        }
+
+        static decimal Num(JToken t) => t == null ? 0 : decimal.Parse((string)t, CultureInfo.InvariantCulture);
+
+        static int Entero(string s) => int.TryParse(s, out int n) ? n : 0;
+    }
+}

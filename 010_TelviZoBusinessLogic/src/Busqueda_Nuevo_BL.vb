@@ -1,0 +1,25 @@
+''' <summary>The generic finder (UC_Buscador_Nuevo): each kind of search (General.eBusqueda_Nuevo) is a row of table
+''' busqueda_nuevo with its query (a SELECT; Filtro is given SQL over its columns as alias a), value and display columns.</summary>
+Public Class Busqueda_Nuevo_BL
+
+    Public Shared Function Obtener(ByVal TipoBusqueda As Integer) As Busqueda_Nuevo_BE
+        Return If(Datos.Obtener(Of Busqueda_Nuevo_BE)("SELECT valuemember, displaymember, nombreformulario FROM busqueda_nuevo WHERE idbusqueda = @id", "@id", TipoBusqueda),
+                  New Busqueda_Nuevo_BE)
+    End Function
+
+    ''' <summary>The rows of the search's query whose value or display column contains Cadena (all when empty) and that meet
+    ''' Filtro (given SQL over a); Flag_Masivo brings every row, otherwise the first 500.</summary>
+    Public Shared Function Listar(ByVal Cadena As String, ByVal Filtro As String, ByVal TipoBusqueda As Integer, ByVal Flag_Sede_Central As Boolean, ByVal Flag_Masivo As Boolean) As DataTable
+        Dim r = Datos.Tabla("SELECT consulta, valuemember, displaymember FROM busqueda_nuevo WHERE idbusqueda = @id", "@id", TipoBusqueda)
+        If r.Rows.Count = 0 Then Throw New ArgumentException("Búsqueda no definida: " & TipoBusqueda)
+        Dim sql = "SELECT * FROM (" & CStr(r.Rows(0)("consulta")) & ") a WHERE 1 = 1" & Datos.Filtro(Filtro)
+        Dim texto = If(Cadena, "").Trim()
+        If texto <> "" Then
+            sql &= " AND (UPPER(CAST(a." & CStr(r.Rows(0)("displaymember")) & " AS varchar(250))) LIKE @t OR CAST(a." & CStr(r.Rows(0)("valuemember")) & " AS varchar(250)) LIKE @t)"
+        End If
+        sql &= " ORDER BY 2"
+        If Not Flag_Masivo Then sql &= " LIMIT 500"
+        Return Datos.Tabla(sql, "@t", "%" & texto.ToUpper() & "%")
+    End Function
+
+End Class

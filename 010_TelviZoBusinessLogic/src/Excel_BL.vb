@@ -1,0 +1,105 @@
+Imports System.IO
+Imports System.IO.Compression
+Imports System.Xml.Linq
+
+''' <summary>Reads the spreadsheets that the import screens load (Excel 2007+ .xlsx: a zip of XML parts) into a DataTable:
+''' the first sheet, the first row as column names, every cell as text. The old binary .xls format is not read.</summary>
+Public Class Excel_BL
+
+    Public Shared Function ConsignacionTortevex(ByVal Archivo As Object) As DataTable
+        Return Leer(Archivo)
+    End Function
+
+    Public Shared Function DetalleProductos(ByVal Archivo As Object) As DataTable
+        Return Leer(Archivo)
+    End Function
+
+    Public Shared Function MotorPromocionesDNI(ByVal Archivo As Object) As DataTable
+        Return Leer(Archivo)
+    End Function
+
+    Public Shared Function MotorPromocionesProducto(ByVal Archivo As Object) As DataTable
+        Return Leer(Archivo)
+    End Function
+
+    Public Shared Function MotorPromocionesProductoCombos(ByVal Archivo As Object) As DataTable
+        Return Leer(Archivo)
+    End Function
+
+    Public Shared Function pedidosTortevex(ByVal Archivo As Object) As DataTable
+        Return Leer(Archivo)
+    End Function
+
+    Public Shared Function skuClientes(ByVal Archivo As Object) As DataTable
+        Return Leer(Archivo)
+    End Function
+
+    Private Shared ReadOnly Ns As XNamespace = "http://schemas.openxmlformats.org/spreadsheetml/2006/main"
+    Private Shared ReadOnly NsRel As XNamespace = "http://schemas.openxmlformats.org/officeDocument/2006/relationships"
+
+    Private Shared Function Leer(ByVal Archivo As Object) As DataTable
+        Dim ruta = CStr(Archivo)
+        If Path.GetExtension(ruta).ToLower() = ".xls" Then Throw New NotSupportedException("Guarde el archivo como libro de Excel (.xlsx): " & ruta)
+        Dim dt As New DataTable
+        Using zip = ZipFile.OpenRead(ruta)
+            Dim compartidas As New List(Of String)
+            Dim ss = zip.GetEntry("xl/sharedStrings.xml")
+            If ss IsNot Nothing Then
+                For Each si In Cargar(ss).Root.Elements(Ns + "si")
+                    compartidas.Add(String.Concat(si.Descendants(Ns + "t").Select(Function(t) t.Value)))
+                Next
+            End If
+            ' The first sheet of the workbook, through its relationship.
+            Dim hoja = Cargar(zip.GetEntry("xl/workbook.xml")).Root.Element(Ns + "sheets").Elements(Ns + "sheet").First()
+            Dim id = hoja.Attribute(NsRel + "id").Value
+            Dim destino = Cargar(zip.GetEntry("xl/_rels/workbook.xml.rels")).Root.Elements().First(Function(r) r.Attribute("Id").Value = id).Attribute("Target").Value
+            Dim parte = If(destino.StartsWith("/"), destino.Substring(1), "xl/" & destino)
+            Dim primera = True
+            For Each fila In Cargar(zip.GetEntry(parte)).Descendants(Ns + "row")
+                Dim valores As New Dictionary(Of Integer, String)
+                For Each c In fila.Elements(Ns + "c")
+                    Dim v = c.Element(Ns + "v")
+                    Dim texto As String
+                    Select Case CStr(c.Attribute("t"))
+                        Case "s" : texto = compartidas(CInt(v.Value))
+                        Case "inlineStr" : texto = String.Concat(c.Descendants(Ns + "t").Select(Function(t) t.Value))
+                        Case Else : texto = If(v Is Nothing, Nothing, v.Value)
+                    End Select
+                    valores(Columna(CStr(c.Attribute("r")))) = texto
+                Next
+                If valores.Count = 0 Then Continue For
+                If primera Then
+                    For i = 0 To valores.Keys.Max()
+                        Dim nombre = If(valores.ContainsKey(i) AndAlso valores(i) <> "", valores(i), "F" & (i + 1))
+                        dt.Columns.Add(If(dt.Columns.Contains(nombre), nombre & "_" & (i + 1), nombre), GetType(String))
+                    Next
+                    primera = False
+                Else
+                    Dim r = dt.NewRow()
+                    For Each kv In valores
+                        If kv.Key < dt.Columns.Count Then r(kv.Key) = If(kv.Value, CObj(DBNull.Value))
+                    Next
+                    dt.Rows.Add(r)
+                End If
+            Next
+        End Using
+        Return dt
+    End Function
+
+    Private Shared Function Cargar(ByVal e As ZipArchiveEntry) As XDocument
+        Using s = e.Open()
+            Return XDocument.Load(s)
+        End Using
+    End Function
+
+    ''' <summary>Zero-based column of a cell reference (A1 -> 0, AB7 -> 27).</summary>
+    Private Shared Function Columna(ByVal Referencia As String) As Integer
+        Dim n = 0
+        For Each ch In Referencia
+            If Not Char.IsLetter(ch) Then Exit For
+            n = n * 26 + (AscW(Char.ToUpper(ch)) - 64)
+        Next
+        Return n - 1
+    End Function
+
+End Class

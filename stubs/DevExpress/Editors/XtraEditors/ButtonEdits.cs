@@ -1,0 +1,679 @@
+// Stand-in for DevExpress.XtraEditors ButtonEdit and the popup editors built on it: LookUpEdit (rows of
+// Properties.DataSource by DisplayMember, EditValue = ValueMember), ComboBoxEdit, DateEdit, SpinEdit, TimeEdit,
+// PopupContainerEdit, CheckedComboBoxEdit, ColorEdit and HyperLinkEdit. Each shows its extra buttons as plain
+// buttons raising ButtonClick; the drop-down itself is the inner WinForms control's own.
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Globalization;
+using System.Linq;
+using System.Windows.Forms;
+using DevExpress.Utils;
+using DevExpress.XtraEditors.Controls;
+using DevExpress.XtraEditors.Repository;
+
+namespace DevExpress.XtraEditors
+{
+    public class ButtonEdit : TextEdit
+    {
+        readonly FlowLayoutPanel strip = new FlowLayoutPanel { Dock = DockStyle.Right, AutoSize = true, WrapContents = false, Margin = Padding.Empty, Padding = Padding.Empty, Visible = false };
+
+        public ButtonEdit()
+        {
+            Controls.Add(strip);
+            Controls.SetChildIndex(strip, 1);
+            Properties.Buttons.Changed += (s, e) => BuildButtons();
+        }
+
+        protected override void OnPropertiesAttached()
+        {
+            Properties.Buttons.Changed += (s, e) => BuildButtons();
+            BuildButtons();
+        }
+
+        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemButtonEdit();
+        public new RepositoryItemButtonEdit Properties => (RepositoryItemButtonEdit)base.Properties;
+
+        public event ButtonPressedEventHandler ButtonClick, ButtonPressed;
+
+        /// <summary>Buttons the inner control already stands for (a drop-down list's arrow) get no plain button.</summary>
+        protected virtual bool ShowsButton(EditorButton b) => true;
+
+        void BuildButtons()
+        {
+            strip.Controls.Clear();
+            foreach (var eb in Properties.Buttons)
+            {
+                if (!eb.Visible || !ShowsButton(eb) || eb.IsDefaultButton && !(GetType() == typeof(ButtonEdit) || this is PopupContainerEdit || this is ColorEdit)) continue;
+                var bt = new Button { Text = eb.DisplayText, Image = eb.Image, Enabled = eb.Enabled, Tag = eb, Margin = Padding.Empty,
+                    Width = eb.Width > 0 ? eb.Width : 22, Height = Math.Max(18, Height - 2), TabStop = false, FlatStyle = FlatStyle.System };
+                bt.Click += (s, e) => PerformClick((EditorButton)((Control)s).Tag);
+                strip.Controls.Add(bt);
+            }
+            strip.Visible = strip.Controls.Count > 0;
+        }
+
+        public void PerformClick(EditorButton button)
+        {
+            if (button == null) return;
+            var e = new ButtonPressedEventArgs(button);
+            ButtonPressed?.Invoke(this, e);
+            ButtonClick?.Invoke(this, e);
+            Properties.RaiseButtonClick(this, e);
+            OnButtonClick(button);
+        }
+
+        protected virtual void OnButtonClick(EditorButton button) { }
+
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            if (Box != null)
+            {
+                Box.Visible = Properties.TextEditStyle != TextEditStyles.HideTextEditor;
+                if (Properties.TextEditStyle == TextEditStyles.DisableTextEditor) Box.ReadOnly = true;
+            }
+        }
+    }
+
+    public class HyperLinkEdit : ButtonEdit
+    {
+        public HyperLinkEdit() { if (Box != null) { Box.ForeColor = Color.Blue; Box.Font = new Font(Box.Font, FontStyle.Underline); Box.DoubleClick += (s, e) => ShowBrowser(); } }
+        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemHyperLinkEdit();
+        public new RepositoryItemHyperLinkEdit Properties => (RepositoryItemHyperLinkEdit)base.Properties;
+        public event EventHandler OpenLink;
+        public void ShowBrowser()
+        {
+            OpenLink?.Invoke(this, EventArgs.Empty);
+            Properties.RaiseOpenLink(this);
+        }
+    }
+
+    public abstract class PopupBaseEdit : ButtonEdit
+    {
+        public new RepositoryItemPopupBase Properties => (RepositoryItemPopupBase)base.Properties;
+        protected override bool ShowsButton(EditorButton b) =>
+            !(b.Kind == ButtonPredefines.Combo || b.Kind == ButtonPredefines.DropDown || b.Kind == ButtonPredefines.Down && IsListInner);
+        bool IsListInner => Inner is ComboBox || Inner is DateTimePicker;
+
+        public event CancelEventHandler QueryPopUp, QueryCloseUp;
+        public event EventHandler Popup, Closed;
+        public event CloseUpEventHandler CloseUp;
+
+        public bool IsPopupOpen { get; protected set; }
+
+        /// <summary>Raises QueryPopUp; false when a handler cancels.</summary>
+        protected bool RaiseQueryPopUp()
+        {
+            var e = new CancelEventArgs();
+            QueryPopUp?.Invoke(this, e);
+            Properties.RaiseQueryPopUp(this, e);
+            return !e.Cancel;
+        }
+
+        protected void RaisePopup() { IsPopupOpen = true; Popup?.Invoke(this, EventArgs.Empty); Properties.RaisePopup(this); }
+
+        protected bool RaiseQueryCloseUp()
+        {
+            var e = new CancelEventArgs();
+            QueryCloseUp?.Invoke(this, e);
+            Properties.RaiseQueryCloseUp(this, e);
+            return !e.Cancel;
+        }
+
+        protected void RaiseClosed(object value, bool accept)
+        {
+            IsPopupOpen = false;
+            var e = new CloseUpEventArgs(value, accept);
+            CloseUp?.Invoke(this, e);
+            Properties.RaiseCloseUp(this, e);
+            Closed?.Invoke(this, EventArgs.Empty);
+            Properties.RaiseClosed(this);
+        }
+
+        public virtual void ShowPopup()
+        {
+            if (Inner is ComboBox c && RaiseQueryPopUp()) c.DroppedDown = true;
+        }
+
+        public virtual void ClosePopup()
+        {
+            if (Inner is ComboBox c) c.DroppedDown = false;
+        }
+
+        public void CancelPopup() => ClosePopup();
+
+        /// <summary>Wires a ComboBox inner control's drop-down to the popup events.</summary>
+        protected void WireCombo(ComboBox c)
+        {
+            c.DropDown += (s, e) => { BeforeDropDown(); RaisePopup(); };
+            c.DropDownClosed += (s, e) => RaiseClosed(EditValue, true);
+        }
+
+        protected virtual void BeforeDropDown() { }
+    }
+
+    public class ComboBoxEdit : PopupBaseEdit
+    {
+        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemComboBox();
+        public new RepositoryItemComboBox Properties => (RepositoryItemComboBox)base.Properties;
+        protected ComboBox Combo => (ComboBox)Inner;
+
+        protected override Control CreateInnerControl()
+        {
+            var c = new ComboBox { DropDownStyle = ComboBoxStyle.DropDown, IntegralHeight = false };
+            c.SelectedIndexChanged += (s, e) =>
+            {
+                if (Updating) return;
+                Syncing = true;
+                try { ChangeEditValue(c.SelectedIndex >= 0 ? Properties.Items[c.SelectedIndex] : null); } finally { Syncing = false; }
+                SelectedIndexChanged?.Invoke(this, EventArgs.Empty);
+                SelectedValueChanged?.Invoke(this, EventArgs.Empty);
+                Properties.RaiseSelectedIndexChanged(this);
+            };
+            c.TextChanged += (s, e) =>
+            {
+                if (Updating || c.SelectedIndex >= 0 && c.Text == Convert.ToString(Properties.Items[c.SelectedIndex])) return;
+                Syncing = true;
+                try { ChangeEditValue(c.Text); } finally { Syncing = false; }
+            };
+            WireCombo(c);
+            return c;
+        }
+
+        public event EventHandler SelectedIndexChanged, SelectedValueChanged;
+
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            var c = Combo;
+            Updating = true;
+            try
+            {
+                c.DropDownStyle = Properties.TextEditStyle == TextEditStyles.Standard ? ComboBoxStyle.DropDown : ComboBoxStyle.DropDownList;
+                c.Items.Clear();
+                foreach (var i in Properties.Items) c.Items.Add(i ?? "");
+                c.Enabled = !Properties.ReadOnly || true;
+            }
+            finally { Updating = false; }
+        }
+
+        protected override void ShowValue(object value)
+        {
+            var c = Combo;
+            int idx = IndexOf(value);
+            if (c.SelectedIndex != idx) c.SelectedIndex = idx;
+            if (idx < 0 && c.DropDownStyle == ComboBoxStyle.DropDown) c.Text = value == null || value is DBNull ? "" : Convert.ToString(value);
+        }
+
+        int IndexOf(object value)
+        {
+            if (value == null || value is DBNull) return -1;
+            for (int i = 0; i < Properties.Items.Count; i++)
+                if (Equals(Properties.Items[i], value) || Convert.ToString(Properties.Items[i]) == Convert.ToString(value)) return i;
+            return -1;
+        }
+
+        public int SelectedIndex
+        {
+            get => IndexOf(EditValue);
+            set => EditValue = value >= 0 && value < Properties.Items.Count ? Properties.Items[value] : null;
+        }
+
+        public object SelectedItem { get => SelectedIndex >= 0 ? Properties.Items[SelectedIndex] : null; set => EditValue = value; }
+    }
+
+    public class ImageComboBoxEdit : ComboBoxEdit
+    {
+        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemImageComboBox();
+        public new RepositoryItemImageComboBox Properties => (RepositoryItemImageComboBox)base.Properties;
+    }
+
+    public class LookUpEditBase : PopupBaseEdit
+    {
+        List<object> rows = new List<object>();
+
+        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemLookUpEdit();
+        public new RepositoryItemLookUpEditBase Properties => (RepositoryItemLookUpEditBase)base.Properties;
+        protected ComboBox Combo => (ComboBox)Inner;
+
+        protected override Control CreateInnerControl()
+        {
+            var c = new ComboBox { DropDownStyle = ComboBoxStyle.DropDownList, IntegralHeight = false };
+            c.SelectedIndexChanged += (s, e) =>
+            {
+                if (Updating) return;
+                int i = c.SelectedIndex;
+                Syncing = true;
+                try { ChangeEditValue(i >= 0 && i < rows.Count ? RepositoryItemLookUpEditBase.GetField(rows[i], Properties.ValueMember) : null); }
+                finally { Syncing = false; }
+            };
+            c.KeyDown += (s, e) =>
+            {
+                if (e.KeyCode == Keys.Delete && !Properties.ReadOnly && Properties.AllowNullInput) { EditValue = null; e.Handled = true; }
+            };
+            WireCombo(c);
+            return c;
+        }
+
+        protected override void BeforeDropDown() => LoadRows();
+
+        /// <summary>Reads the rows of DataSource again into the list.</summary>
+        protected void LoadRows()
+        {
+            var list = Properties.GetRows();
+            var fresh = new List<object>(list.Count);
+            foreach (var r in list) fresh.Add(r);
+            var c = Combo;
+            Updating = true;
+            try
+            {
+                rows = fresh;
+                c.BeginUpdate();
+                c.Items.Clear();
+                foreach (var r in rows) c.Items.Add(Convert.ToString(RepositoryItemLookUpEditBase.GetField(r, Properties.DisplayMember)) ?? "");
+                c.EndUpdate();
+                int idx = IndexOfValue(EditValue);
+                c.SelectedIndex = idx;
+            }
+            finally { Updating = false; }
+        }
+
+        int IndexOfValue(object value)
+        {
+            for (int i = 0; i < rows.Count; i++)
+                if (RepositoryItemLookUpEditBase.SameKey(RepositoryItemLookUpEditBase.GetField(rows[i], Properties.ValueMember), value)) return i;
+            return -1;
+        }
+
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            Combo.Enabled = true;
+            LoadRows();
+        }
+
+        protected override void ShowValue(object value)
+        {
+            int idx = IndexOfValue(value);
+            if (idx < 0 && value != null && !(value is DBNull)) { LoadRows(); return; }
+            if (Combo.SelectedIndex != idx) Combo.SelectedIndex = idx;
+        }
+
+        protected override object ParseText(string text) =>
+            string.IsNullOrEmpty(text) ? null : Properties.GetKeyValueByDisplayText(text);
+
+        public int ItemIndex
+        {
+            get => Properties.GetIndexByKeyValue(EditValue);
+            set => EditValue = Properties.GetDataSourceValue(Properties.ValueMember, value);
+        }
+
+        /// <summary>The value of a field of the row EditValue points at.</summary>
+        public object GetColumnValue(string fieldName) =>
+            RepositoryItemLookUpEditBase.GetField(Properties.GetDataSourceRowByKeyValue(EditValue), fieldName);
+
+        public object GetSelectedDataRow() => Properties.GetDataSourceRowByKeyValue(EditValue);
+    }
+
+    public class LookUpEdit : LookUpEditBase
+    {
+        protected override Size DefaultEditSize => new Size(100, 20);
+        public new RepositoryItemLookUpEdit Properties => (RepositoryItemLookUpEdit)base.Properties;
+    }
+
+    public class DateEdit : PopupBaseEdit
+    {
+        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemDateEdit();
+        public new RepositoryItemDateEdit Properties => (RepositoryItemDateEdit)base.Properties;
+        DateTimePicker Picker => (DateTimePicker)Inner;
+
+        protected override Control CreateInnerControl()
+        {
+            var p = new DateTimePicker { Format = DateTimePickerFormat.Short };
+            p.ValueChanged += (s, e) => { if (!Updating) Push(p.Value); };
+            p.CloseUp += (s, e) => { if (EditValue == null || EditValue is DBNull) Push(p.Value); RaiseClosed(EditValue, true); };
+            p.DropDown += (s, e) => RaisePopup();
+            p.KeyDown += (s, e) =>
+            {
+                if ((e.KeyCode == Keys.Delete || e.KeyCode == Keys.Back) && Properties.AllowNullInput && !Properties.ReadOnly) { EditValue = null; e.Handled = true; }
+            };
+            return p;
+        }
+
+        void Push(DateTime value)
+        {
+            Syncing = true;
+            try { ChangeEditValue(WithTime ? value : value.Date); } finally { Syncing = false; }
+            ShowFormat(EditValue);
+        }
+
+        bool WithTime => FormatString.IndexOfAny(new[] { 'H', 'h', 'm', 's', 'T', 'G', 'g', 'F', 'f' }) >= 0 && FormatString != "d";
+
+        string FormatString
+        {
+            get
+            {
+                string f = Properties.Mask.UseMaskAsDisplayFormat && !string.IsNullOrEmpty(Properties.Mask.EditMask)
+                    ? Properties.Mask.EditMask : Properties.DisplayFormat.FormatString;
+                return string.IsNullOrEmpty(f) ? "d" : f;
+            }
+        }
+
+        void ShowFormat(object value)
+        {
+            var p = Picker;
+            if (value == null || value is DBNull) { p.Format = DateTimePickerFormat.Custom; p.CustomFormat = " "; return; }
+            string f = FormatString;
+            if (f == "d") p.Format = DateTimePickerFormat.Short;
+            else if (f == "D") p.Format = DateTimePickerFormat.Long;
+            else if (f == "t" || f == "T") p.Format = DateTimePickerFormat.Time;
+            else
+            {
+                if (f.Length == 1) f = CultureInfo.CurrentCulture.DateTimeFormat.GetAllDateTimePatterns(f[0]).FirstOrDefault() ?? "d";
+                p.Format = DateTimePickerFormat.Custom; p.CustomFormat = f;
+            }
+        }
+
+        protected override void ShowValue(object value)
+        {
+            var p = Picker;
+            ShowFormat(value);
+            if (value == null || value is DBNull) return;
+            DateTime d;
+            try { d = Convert.ToDateTime(value, CultureInfo.CurrentCulture); } catch (Exception) { return; }
+            if (d < p.MinDate) d = p.MinDate;
+            if (d > p.MaxDate) d = p.MaxDate;
+            p.Value = d;
+        }
+
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            Picker.Enabled = true;
+        }
+
+        protected override object ParseText(string text)
+        {
+            if (string.IsNullOrWhiteSpace(text)) return null;
+            return DateTime.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.None, out DateTime d) ? (object)d : null;
+        }
+
+        public DateTime DateTime
+        {
+            get => EditValue is DateTime d ? d : EditValue == null || EditValue is DBNull ? DateTime.MinValue : Convert.ToDateTime(EditValue);
+            set => EditValue = value;
+        }
+
+        public override void ShowPopup() { if (RaiseQueryPopUp()) Picker.Focus(); }
+    }
+
+    public class SpinEdit : ButtonEdit
+    {
+        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemSpinEdit();
+        public new RepositoryItemSpinEdit Properties => (RepositoryItemSpinEdit)base.Properties;
+        NumericUpDown Spin => (NumericUpDown)Inner;
+
+        public SpinEdit() { base.EditValue = 0m; }
+
+        protected override bool ShowsButton(EditorButton b) =>
+            !(b.Kind == ButtonPredefines.Combo || b.Kind == ButtonPredefines.Up || b.Kind == ButtonPredefines.Down || b.Kind == ButtonPredefines.DropDown);
+
+        protected override Control CreateInnerControl()
+        {
+            var n = new NumericUpDown { Minimum = -1000000000000m, Maximum = 1000000000000m, DecimalPlaces = 0, TextAlign = HorizontalAlignment.Right };
+            n.ValueChanged += (s, e) => { if (!Updating) Push(n.Value); };
+            n.TextChanged += (s, e) =>
+            {
+                if (Updating) return;
+                if (decimal.TryParse(n.Text, NumberStyles.Number, CultureInfo.CurrentCulture, out decimal d)) Push(d);
+            };
+            return n;
+        }
+
+        void Push(decimal d)
+        {
+            Syncing = true;
+            try { ChangeEditValue(d); } finally { Syncing = false; }
+        }
+
+        protected override void ApplyProperties()
+        {
+            base.ApplyProperties();
+            var n = Spin;
+            var p = Properties;
+            Updating = true;
+            try
+            {
+                bool limited = p.MinValue != 0 || p.MaxValue != 0;
+                n.Minimum = limited ? p.MinValue : -1000000000000m;
+                n.Maximum = limited && p.MaxValue >= p.MinValue ? p.MaxValue : 1000000000000m;
+                n.Increment = p.Increment;
+                int dp = p.Mask.DecimalPlaces;
+                if (dp < 0 && p.DisplayFormat.FormatType == FormatType.Numeric && p.DisplayFormat.FormatString.Length > 1
+                    && int.TryParse(p.DisplayFormat.FormatString.Substring(1), out int f)) dp = f;
+                n.DecimalPlaces = !p.IsFloatValue ? 0 : dp >= 0 ? Math.Min(dp, 10) : 2;
+                n.ThousandsSeparator = (p.Mask.EditMask ?? "").StartsWith("n", StringComparison.OrdinalIgnoreCase);
+                n.ReadOnly = p.ReadOnly;
+                n.InterceptArrowKeys = !p.ReadOnly;
+            }
+            finally { Updating = false; }
+        }
+
+        protected override void ShowValue(object value)
+        {
+            var n = Spin;
+            decimal d = 0;
+            if (value != null && !(value is DBNull)) try { d = Convert.ToDecimal(value, CultureInfo.CurrentCulture); } catch (Exception) { }
+            d = Math.Max(n.Minimum, Math.Min(n.Maximum, d));
+            if (n.Value != d) n.Value = d;
+            n.Text = d.ToString((n.ThousandsSeparator ? "N" : "F") + n.DecimalPlaces, CultureInfo.CurrentCulture);
+        }
+
+        protected override object ParseText(string text) =>
+            decimal.TryParse(text, NumberStyles.Number, CultureInfo.CurrentCulture, out decimal d) ? d : 0m;
+
+        public decimal Value
+        {
+            get { try { return EditValue == null || EditValue is DBNull ? 0m : Convert.ToDecimal(EditValue); } catch (Exception) { return 0m; } }
+            set => EditValue = value;
+        }
+    }
+
+    public class TimeEdit : ButtonEdit
+    {
+        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemTimeEdit();
+        public new RepositoryItemTimeEdit Properties => (RepositoryItemTimeEdit)base.Properties;
+        DateTimePicker Picker => (DateTimePicker)Inner;
+        protected override bool ShowsButton(EditorButton b) => false;
+
+        protected override Control CreateInnerControl()
+        {
+            var p = new DateTimePicker { Format = DateTimePickerFormat.Time, ShowUpDown = true };
+            p.ValueChanged += (s, e) =>
+            {
+                if (Updating) return;
+                Syncing = true;
+                try { ChangeEditValue(p.Value); } finally { Syncing = false; }
+            };
+            return p;
+        }
+
+        protected override void ShowValue(object value)
+        {
+            if (value == null || value is DBNull) return;
+            try
+            {
+                DateTime d = value is TimeSpan ts ? DateTime.Today.Add(ts) : Convert.ToDateTime(value);
+                if (d < Picker.MinDate) d = Picker.MinDate;
+                Picker.Value = d;
+            }
+            catch (Exception) { }
+        }
+
+        public DateTime Time { get => EditValue is DateTime d ? d : Picker.Value; set => EditValue = value; }
+    }
+
+    public class ColorEdit : ButtonEdit
+    {
+        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemColorEdit();
+        public new RepositoryItemColorEdit Properties => (RepositoryItemColorEdit)base.Properties;
+        protected override bool ShowsButton(EditorButton b) => true;
+
+        public ColorEdit()
+        {
+            if (Properties.Buttons.Count == 0) Properties.Buttons.Add(new EditorButton(ButtonPredefines.Ellipsis));
+            if (Box != null) Box.ReadOnly = true;
+        }
+
+        protected override void OnButtonClick(EditorButton button)
+        {
+            if (Properties.ReadOnly) return;
+            using (var d = new ColorDialog { Color = Color })
+                if (d.ShowDialog(FindForm()) == DialogResult.OK) Color = d.Color;
+        }
+
+        protected override void ShowValue(object value)
+        {
+            if (Box == null) return;
+            var c = Color;
+            Box.BackColor = c.IsEmpty ? SystemColors.Window : c;
+            Box.Text = c.IsEmpty ? "" : c.IsNamedColor ? c.Name : $"{c.R}, {c.G}, {c.B}";
+        }
+
+        public Color Color
+        {
+            get
+            {
+                var v = EditValue;
+                if (v is Color c) return c;
+                if (v == null || v is DBNull) return Color.Empty;
+                try { return Color.FromArgb(Convert.ToInt32(v)); } catch (Exception) { return Color.Empty; }
+            }
+            set => EditValue = Properties.StoreColorAsInteger ? (object)value.ToArgb() : value;
+        }
+    }
+
+    /// <summary>Shows Properties.PopupControl under the editor; QueryResultValue gives the EditValue on close.</summary>
+    public class PopupContainerEdit : PopupBaseEdit
+    {
+        ToolStripDropDown drop;
+
+        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemPopupContainerEdit();
+        public new RepositoryItemPopupContainerEdit Properties => (RepositoryItemPopupContainerEdit)base.Properties;
+
+        public PopupContainerEdit()
+        {
+            if (Box != null) { Box.ReadOnly = true; Box.Click += (s, e) => ShowPopup(); }
+            if (Properties.Buttons.Count == 0) Properties.Buttons.Add(new EditorButton(ButtonPredefines.Combo));
+        }
+
+        protected override bool ShowsButton(EditorButton b) => true;
+
+        protected override void OnButtonClick(EditorButton button)
+        {
+            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown) { if (IsPopupOpen) ClosePopup(); else ShowPopup(); }
+        }
+
+        protected virtual Control PopupContent => Properties.PopupControl;
+
+        public override void ShowPopup()
+        {
+            var content = PopupContent;
+            if (content == null || IsPopupOpen || !RaiseQueryPopUp()) return;
+            content.Visible = true;
+            drop = new ToolStripDropDown { AutoClose = Properties.CloseOnOuterMouseClick, Padding = Padding.Empty };
+            var host = new ToolStripControlHost(content) { AutoSize = false, Size = content.Size, Margin = Padding.Empty, Padding = Padding.Empty };
+            drop.Items.Add(host);
+            drop.Closing += (s, e) => { if (e.CloseReason != ToolStripDropDownCloseReason.CloseCalled && !RaiseQueryCloseUp()) e.Cancel = true; };
+            drop.Closed += (s, e) => AfterClose();
+            RaisePopup();
+            drop.Show(this, new Point(0, Height));
+        }
+
+        void AfterClose()
+        {
+            var r = new QueryResultValueEventArgs { Value = EditValue };
+            QueryResultValue?.Invoke(this, r);
+            Properties.RaiseQueryResultValue(this, r);
+            var content = PopupContent;
+            if (drop != null) { drop.Items.Clear(); drop.Dispose(); drop = null; }
+            if (content != null) content.Visible = false;
+            OnPopupClosed();
+            EditValue = r.Value;
+            RaiseClosed(EditValue, true);
+        }
+
+        protected virtual void OnPopupClosed() { }
+
+        public override void ClosePopup() { if (drop != null) drop.Close(ToolStripDropDownCloseReason.CloseCalled); }
+
+        public event QueryResultValueEventHandler QueryResultValue;
+    }
+
+    /// <summary>A text of checked values ("a, b") edited through a checked list.</summary>
+    public class CheckedComboBoxEdit : PopupContainerEdit
+    {
+        readonly CheckedListBox list = new CheckedListBox { CheckOnClick = true, BorderStyle = BorderStyle.None };
+        readonly Panel panel = new Panel { BorderStyle = BorderStyle.FixedSingle };
+
+        public CheckedComboBoxEdit()
+        {
+            list.Dock = DockStyle.Fill;
+            panel.Controls.Add(list);
+            panel.Visible = false;
+        }
+
+        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemCheckedComboBoxEdit();
+        public new RepositoryItemCheckedComboBoxEdit Properties => (RepositoryItemCheckedComboBoxEdit)base.Properties;
+
+        protected override Control PopupContent
+        {
+            get
+            {
+                Properties.LoadDataSourceItems();
+                SetEditValue(EditValue);
+                list.Items.Clear();
+                foreach (var i in Properties.Items) list.Items.Add(i, i.CheckState == CheckState.Checked);
+                panel.Size = new Size(Math.Max(Width, 150), Math.Min(300, 8 + list.ItemHeight * Math.Max(1, Properties.Items.Count) + 4));
+                return panel;
+            }
+        }
+
+        protected override void OnPopupClosed()
+        {
+            for (int i = 0; i < list.Items.Count && i < Properties.Items.Count; i++)
+                Properties.Items[i].CheckState = list.GetItemChecked(i) ? CheckState.Checked : CheckState.Unchecked;
+            RefreshEditValue();
+        }
+
+        string Separator => Properties.SeparatorChar + " ";
+
+        /// <summary>EditValue made again from the checked items.</summary>
+        public new void RefreshEditValue()
+        {
+            var vals = Properties.Items.Where(i => i.CheckState == CheckState.Checked).Select(i => Convert.ToString(i.Value, CultureInfo.InvariantCulture));
+            EditValue = string.Join(Separator, vals);
+        }
+
+        /// <summary>Checks the items whose values the text lists.</summary>
+        public void SetEditValue(object value)
+        {
+            var parts = new HashSet<string>(Convert.ToString(value ?? "").Split(Properties.SeparatorChar).Select(p => p.Trim()).Where(p => p.Length > 0));
+            foreach (var i in Properties.Items) i.CheckState = parts.Contains(Convert.ToString(i.Value, CultureInfo.InvariantCulture).Trim()) ? CheckState.Checked : CheckState.Unchecked;
+            EditValue = value;
+        }
+
+        public void CheckAll() { foreach (var i in Properties.Items) i.CheckState = CheckState.Checked; RefreshEditValue(); }
+        public void UnCheckAll() { foreach (var i in Properties.Items) i.CheckState = CheckState.Unchecked; RefreshEditValue(); }
+
+        public override string GetDisplayText()
+        {
+            var parts = new HashSet<string>(Convert.ToString(EditValue ?? "").Split(Properties.SeparatorChar).Select(p => p.Trim()));
+            var names = Properties.Items.Where(i => parts.Contains(Convert.ToString(i.Value, CultureInfo.InvariantCulture).Trim())).Select(i => i.ToString()).ToList();
+            return names.Count > 0 ? string.Join(Separator, names) : Convert.ToString(EditValue ?? "");
+        }
+    }
+}

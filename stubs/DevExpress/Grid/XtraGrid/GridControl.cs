@@ -1,0 +1,377 @@
+// Stand-in for the DevExpress grid control (DevExpress.XtraGrid): holds a DataSource and shows its rows through
+// the main view's visible columns in a DataGridView; only the members the callers of 006 use.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Linq;
+using System.Windows.Forms;
+using DevExpress.LookAndFeel;
+using DevExpress.Utils;
+using DevExpress.XtraEditors.Repository;
+using DevExpress.XtraGrid.Columns;
+using DevExpress.XtraGrid.Views.Base;
+using DevExpress.XtraGrid.Views.Grid;
+
+namespace DevExpress.XtraGrid
+{
+    public class GridControlNavigator
+    {
+        public Padding Margin { get; set; }
+        public DefaultBoolean AllowHtmlTextInToolTip { get; set; }
+        public DevExpress.XtraEditors.Controls.BorderStyles ButtonStyle { get; set; }
+        public DevExpress.XtraEditors.NavigatorButtonsTextLocation TextLocation { get; set; }
+        public ToolTipIconType ToolTipIconType { get; set; }
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+        public bool Visible { get; set; }
+        public event EventHandler Click;
+        internal void OnClick() => Click?.Invoke(this, EventArgs.Empty);
+    }
+
+    public class ViewRepositoryCollection : List<BaseView>
+    {
+        public void AddRange(BaseView[] views) => base.AddRange(views);
+    }
+
+    public class GridControl : UserControl, ISupportInitialize
+    {
+        public const int InvalidRowHandle = int.MinValue;
+        public const int NewItemRowHandle = int.MinValue + 1;
+        public const int AutoFilterRowHandle = int.MinValue + 2;
+
+        object dataSource;
+        string dataMember = "";
+        BaseView mainView;
+        internal GridDisplay Display { get; }
+
+        public GridControl()
+        {
+            Display = new GridDisplay(this);
+            Controls.Add(Display.Table);
+            Controls.Add(Display.Footer);
+            Controls.Add(Display.EditorHost);
+            Display.EditorHost.BringToFront();
+        }
+
+        public GridControlNavigator EmbeddedNavigator { get; } = new GridControlNavigator();
+        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+        public ViewRepositoryCollection ViewCollection { get; } = new ViewRepositoryCollection();
+        public RepositoryItemCollection RepositoryItems { get; } = new RepositoryItemCollection();
+        public GridLevelTree LevelTree { get; } = new GridLevelTree();
+        public object MenuManager { get; set; }
+        public DefaultBoolean AllowRestoreSelectionAndFocusedRow { get; set; }
+        public bool UseEmbeddedNavigator { get; set; }
+        public bool ShowOnlyPredefinedDetails { get; set; }
+
+        public event EventHandler DataSourceChanged;
+
+        public object DataSource
+        {
+            get => dataSource;
+            set
+            {
+                dataSource = value;
+                (mainView as ColumnView)?.DataSourceChanged();
+                DataSourceChanged?.Invoke(this, EventArgs.Empty);
+            }
+        }
+
+        public string DataMember
+        {
+            get => dataMember;
+            set { dataMember = value ?? ""; (mainView as ColumnView)?.DataSourceChanged(); }
+        }
+
+        public BaseView MainView
+        {
+            get => mainView;
+            set
+            {
+                mainView = value;
+                if (value == null) return;
+                if (!ViewCollection.Contains(value)) ViewCollection.Add(value);
+                if (value.GridControl != this) value.GridControl = this;
+                value.DataSourceChanged();
+            }
+        }
+
+        public BaseView DefaultView => mainView;
+        public BaseView FocusedView { get => mainView; set { } }
+        public BaseView[] Views => ViewCollection.ToArray();
+
+        internal void AttachView(BaseView view)
+        {
+            if (!ViewCollection.Contains(view)) ViewCollection.Add(view);
+            if (mainView == null) MainView = view;
+        }
+
+        public void RefreshDataSource() => (mainView as ColumnView)?.RefreshData();
+        public void BeginUpdate() => mainView?.BeginUpdate();
+        public void EndUpdate() => mainView?.EndUpdate();
+        public void BeginInit() { }
+        public void EndInit() { }
+        public void ForceInitialize() { }
+
+        public void ExportToXls(string filePath) => (mainView as ColumnView)?.ExportToXls(filePath);
+        public void ExportToXls(string filePath, object options) => ExportToXls(filePath);
+        public void ExportToXlsx(string filePath) => (mainView as ColumnView)?.ExportToXlsx(filePath);
+        public void ExportToXlsx(string filePath, object options) => ExportToXlsx(filePath);
+        public void ExportToText(string filePath) => (mainView as ColumnView)?.ExportToText(filePath);
+
+        internal void RaiseDoubleClick(EventArgs e) => OnDoubleClick(e);
+        internal void RaiseClick(EventArgs e) => OnClick(e);
+        internal void RaiseKeyDown(KeyEventArgs e) => OnKeyDown(e);
+    }
+
+    /// <summary>The DataGridView that shows the main view's rows (virtual mode: each cell asks the view).</summary>
+    internal sealed class GridDisplay
+    {
+        readonly GridControl grid;
+        internal DataGridView Table { get; }
+        internal Panel EditorHost { get; } = new Panel { Visible = false };
+        internal Label Footer { get; } = new Label { Dock = DockStyle.Bottom, Height = 20, Visible = false, TextAlign = ContentAlignment.MiddleRight };
+        List<GridColumn> columns = new List<GridColumn>();
+        ColumnView view;
+        int sync;
+
+        internal GridDisplay(GridControl grid)
+        {
+            this.grid = grid;
+            Table = new DataGridView
+            {
+                Dock = DockStyle.Fill, VirtualMode = true, AllowUserToAddRows = false, AllowUserToDeleteRows = false,
+                AutoGenerateColumns = false, SelectionMode = DataGridViewSelectionMode.FullRowSelect,
+                MultiSelect = false, RowHeadersWidth = 24, BackgroundColor = SystemColors.Window,
+                EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2,
+            };
+            Table.CellValueNeeded += (s, e) =>
+            {
+                if (view == null || e.ColumnIndex >= columns.Count) return;
+                object v = view.GetRowCellValue(e.RowIndex, columns[e.ColumnIndex]);
+                e.Value = Table.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn ? (v is DBNull ? null : v)
+                    : ColumnView.FormatValue(columns[e.ColumnIndex], v);
+            };
+            Table.CellValuePushed += (s, e) =>
+            {
+                if (sync > 0 || view == null || e.ColumnIndex >= columns.Count) return;
+                object old = view.GetRowCellValue(e.RowIndex, columns[e.ColumnIndex]);
+                if (Equals(e.Value, old) || (e.Value is string t && t == ColumnView.FormatValue(columns[e.ColumnIndex], old))) return;
+                view.EditCell(e.RowIndex, columns[e.ColumnIndex], e.Value);
+            };
+            Table.CellBeginEdit += (s, e) =>
+            {
+                if (view == null || e.ColumnIndex >= columns.Count) return;
+                var c = columns[e.ColumnIndex];
+                var item = (view as GridView)?.GetCellEditor(e.RowIndex, c) ?? c.ColumnEdit;
+                if (!view.CanEdit(c) || (item != null && item.ReadOnly)) e.Cancel = true;
+                else if (item != null && item.GetType() != typeof(RepositoryItem) && item.GetType() != typeof(RepositoryItemTextEdit)
+                    && !(Table.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn))
+                {
+                    e.Cancel = true;
+                    int row = e.RowIndex, col = e.ColumnIndex;
+                    if (Table.IsHandleCreated) Table.BeginInvoke((Action)(() => ShowEditor(row, col, item)));
+                }
+            };
+            Table.Scroll += (s, e) => CloseEditor(true);
+            Table.CurrentCellDirtyStateChanged += (s, e) =>
+            {
+                if (Table.CurrentCell is DataGridViewCheckBoxCell) Table.CommitEdit(DataGridViewDataErrorContexts.Commit);
+            };
+            Table.CellFormatting += (s, e) =>
+            {
+                if (view == null || e.RowIndex < 0 || e.ColumnIndex >= columns.Count) return;
+                view.StyleCell(e.RowIndex, columns[e.ColumnIndex], e.CellStyle);
+            };
+            Table.DataError += (s, e) => { e.ThrowException = false; };
+            Table.CurrentCellChanged += (s, e) =>
+            {
+                CloseEditor(true);
+                if (sync > 0 || view == null || Table.CurrentCell == null) return;
+                view.SetFocusFromDisplay(Table.CurrentCell.RowIndex);
+            };
+            Table.SelectionChanged += (s, e) =>
+            {
+                if (sync > 0 || view == null) return;
+                view.SetSelectionFromDisplay(Table.SelectedRows.Cast<DataGridViewRow>().Select(r => r.Index));
+            };
+            Table.CellClick += (s, e) =>
+            {
+                if (e.RowIndex >= 0 && e.ColumnIndex >= 0 && Table.CurrentCell != null && Table.CurrentCell.RowIndex == e.RowIndex
+                    && Table.CurrentCell.ColumnIndex == e.ColumnIndex && !Table.IsCurrentCellInEditMode) Table.BeginEdit(true);
+                if (view is GridView gv && e.RowIndex >= 0 && e.ColumnIndex >= 0 && e.ColumnIndex < columns.Count)
+                {
+                    var p = Table.PointToClient(Control.MousePosition);
+                    gv.RaiseRowCellClick(new RowCellClickEventArgs(new MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0),
+                        e.RowIndex, columns[e.ColumnIndex], gv.GetRowCellValue(e.RowIndex, columns[e.ColumnIndex])));
+                }
+            };
+            Table.Click += (s, e) => { view?.RaiseClick(e); grid.RaiseClick(e); };
+            Table.DoubleClick += (s, e) => { view?.RaiseDoubleClick(e); grid.RaiseDoubleClick(e); };
+            Table.KeyDown += (s, e) => { view?.RaiseKeyDown(e); if (!e.Handled) grid.RaiseKeyDown(e); };
+            Table.KeyPress += (s, e) => view?.RaiseKeyPress(e);
+        }
+
+        /// <summary>Shows the view's visible columns and its row count again.</summary>
+        internal void Reload(ColumnView v)
+        {
+            if (v != grid.MainView) return;
+            view = v;
+            sync++;
+            try
+            {
+                CloseEditor(false);
+                if (Table.IsCurrentCellInEditMode) Table.CancelEdit();
+                var now = v.VisibleColumns.ToList();
+                if (!now.SequenceEqual(columns) || Table.Columns.Count != now.Count)
+                {
+                    Table.Columns.Clear();
+                    columns = now;
+                    foreach (var c in columns)
+                    {
+                        Type t = Nullable.GetUnderlyingType(v.GetColumnType(c)) ?? v.GetColumnType(c);
+                        DataGridViewColumn dc = t == typeof(bool) ? (DataGridViewColumn)new DataGridViewCheckBoxColumn()
+                            : new DataGridViewTextBoxColumn { ValueType = typeof(string) };
+                        dc.HeaderText = c.Caption;
+                        dc.Width = Math.Max(20, c.Width);
+                        dc.SortMode = DataGridViewColumnSortMode.NotSortable;
+                        dc.Frozen = c.Fixed == FixedStyle.Left;
+                        if (c.AppearanceCell.Options.UseTextOptions || c.AppearanceCell.TextOptions.HAlignment != HorzAlignment.Default)
+                            dc.DefaultCellStyle.Alignment = c.AppearanceCell.TextOptions.HAlignment == HorzAlignment.Far ? DataGridViewContentAlignment.MiddleRight
+                                : c.AppearanceCell.TextOptions.HAlignment == HorzAlignment.Center ? DataGridViewContentAlignment.MiddleCenter : DataGridViewContentAlignment.MiddleLeft;
+                        Table.Columns.Add(dc);
+                    }
+                }
+                else
+                    for (int i = 0; i < columns.Count; i++) Table.Columns[i].HeaderText = columns[i].Caption;
+                var gv = v as GridView;
+                Table.MultiSelect = gv?.OptionsSelection.MultiSelect ?? false;
+                Table.ReadOnly = false;
+                Table.RowCount = 0;
+                Table.RowCount = v.RowCount;
+                Table.Invalidate();
+                string footer = gv?.FooterText();
+                Footer.Text = footer ?? "";
+                Footer.Visible = footer != null;
+            }
+            finally { sync--; }
+            FocusRow(v, v.FocusedRowHandle);
+        }
+
+        internal void FocusRow(ColumnView v, int rowHandle)
+        {
+            if (v != view || rowHandle < 0 || rowHandle >= Table.RowCount || Table.Columns.Count == 0) return;
+            sync++;
+            try
+            {
+                int col = Math.Max(0, columns.IndexOf(v.FocusedColumn));
+                Table.CurrentCell = Table.Rows[rowHandle].Cells[col];
+            }
+            catch (InvalidOperationException) { }
+            finally { sync--; }
+        }
+
+        internal void ShowSelection(ColumnView v, IEnumerable<int> rowHandles)
+        {
+            if (v != view) return;
+            sync++;
+            try
+            {
+                var set = new HashSet<int>(rowHandles);
+                foreach (DataGridViewRow r in Table.Rows) r.Selected = set.Contains(r.Index);
+            }
+            finally { sync--; }
+        }
+
+        internal void ShowError(int rowHandle, string text)
+        {
+            if (rowHandle >= 0 && rowHandle < Table.RowCount) Table.Rows[rowHandle].ErrorText = text ?? "";
+        }
+
+        internal void InvalidateRow(int rowHandle)
+        {
+            if (rowHandle >= 0 && rowHandle < Table.RowCount) Table.InvalidateRow(rowHandle);
+        }
+
+        internal void BeginEdit(ColumnView v) { if (v == view && Table.CurrentCell != null) Table.BeginEdit(true); }
+        internal void EndEdit(ColumnView v)
+        {
+            if (v != view) return;
+            CloseEditor(true);
+            if (Table.IsCurrentCellInEditMode) Table.EndEdit();
+        }
+        internal void PostEdit(ColumnView v)
+        {
+            if (v != view) return;
+            if (editor != null) view.EditCell(editorRow, editorColumn, editor.EditValue);
+            else if (Table.IsCurrentCellInEditMode) Table.CommitEdit(DataGridViewDataErrorContexts.Commit);
+        }
+
+        // A column with its own editor (lookup, date, button edit ...) edits through that editor, laid over the cell.
+        DevExpress.XtraEditors.BaseEdit editor;
+        int editorRow;
+        GridColumn editorColumn;
+
+        void ShowEditor(int row, int column, RepositoryItem item)
+        {
+            CloseEditor(true);
+            var ed = item.CreateBoundEditor();
+            object v = view.GetRowCellValue(row, columns[column]);
+            ed.EditValue = v is DBNull ? null : v;
+            var r = Table.GetCellDisplayRectangle(column, row, false);
+            r.Offset(Table.Location);
+            ed.Dock = DockStyle.Fill;
+            editor = ed; editorRow = row; editorColumn = columns[column];
+            ed.Leave += (s, e) => { if (Table.IsHandleCreated) Table.BeginInvoke((Action)(() => { if (editor == ed) CloseEditor(true); })); };
+            ed.KeyDown += (s, e) =>
+            {
+                if (e.KeyCode == Keys.Escape) CloseEditor(false);
+                else if (e.KeyCode == Keys.Enter) CloseEditor(true);
+            };
+            EditorHost.Controls.Add(ed);
+            EditorHost.Bounds = r;
+            EditorHost.Visible = true;
+            ed.Focus();
+        }
+
+        internal void CloseEditor(bool commit)
+        {
+            if (editor == null) return;
+            var ed = editor;
+            editor = null;
+            if (commit && !Equals(ed.EditValue, view.GetRowCellValue(editorRow, editorColumn))) view.EditCell(editorRow, editorColumn, ed.EditValue);
+            EditorHost.Visible = false;
+            EditorHost.Controls.Remove(ed);
+            ed.Dispose();
+            InvalidateRow(editorRow);
+            Table.Focus();
+        }
+
+        internal void BestFit(GridColumn c)
+        {
+            int i = c == null ? -1 : columns.IndexOf(c);
+            if (c == null) Table.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells);
+            else if (i >= 0) Table.AutoResizeColumn(i, DataGridViewAutoSizeColumnMode.DisplayedCells);
+        }
+    }
+
+    public class GridSplitContainer : SplitContainer
+    {
+        public GridControl Grid { get; set; }
+    }
+}
+
+namespace DevExpress.XtraGrid.Blending
+{
+    public class AlphaStyleCollection : Dictionary<string, int>
+    {
+        public void AddReplace(string name, int alpha) => this[name] = alpha;
+    }
+
+    /// <summary>Translucent styles of a grid: kept, not drawn.</summary>
+    public class XtraGridBlending : Component
+    {
+        public AlphaStyleCollection AlphaStyles { get; } = new AlphaStyleCollection();
+        public GridControl GridControl { get; set; }
+        public bool Enabled { get; set; } = true;
+    }
+}
