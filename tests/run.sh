@@ -1,18 +1,27 @@
 #!/usr/bin/env bash
-# Builds the solution and runs every test assembly under Mono with xunit's console runner.
-# Prints the result last as a line 'N passed, N failed'.
+# Builds the solution, starts the services the tests use (PostgreSQL with the SQL Server stand-in,
+# RabbitMQ, the WhatsApp stand-in) and runs every test assembly under Mono with xunit's console runner,
+# on a virtual display where there is none (each assembly gets at most 15 minutes). Prints the result last as a line 'N passed, N failed'.
 set -u
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
 dotnet build TelviZo.sln -nologo -v q -clp:ErrorsOnly || { echo "0 passed, 1 failed"; exit 1; }
+bash stubs/SqlServer/start.sh >/dev/null || { echo "0 passed, 1 failed"; exit 1; }
+bash stubs/RabbitMQ/start.sh || { echo "0 passed, 1 failed"; exit 1; }
+bash stubs/WhatsApp/start.sh >/dev/null || { echo "0 passed, 1 failed"; exit 1; }
+if [ -z "${DISPLAY:-}" ]; then
+  Xvfb :91 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!
+  export DISPLAY=:91; trap 'kill $xvfb' EXIT; sleep 1
+fi
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 passed=0; failed=0; status=0
 for dll in tests/*/bin/Debug/*Tests.dll; do
   name=$(basename "$dll" .dll)
-  mono "$runner" "$dll" -noappdomain -xml "/tmp/$name.xml" || status=1
+  rm -f "/tmp/$name.xml"
+  (cd "$(dirname "$dll")" && timeout 900 mono "$runner" "$name.dll" -noappdomain -parallel none -xml "/tmp/$name.xml") || status=1
   [ -f "/tmp/$name.xml" ] || { failed=$((failed+1)); continue; }
   p=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -o 'passed="[0-9]*"' | grep -o '[0-9]*')
-  f=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -oE ' (failed|errors)="[0-9]*"' | grep -o '[0-9]*' | awk "{s+=\$1} END {print s+0}")
+  f=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -oE ' (failed|errors)="[0-9]*"' | grep -o '[0-9]*' | awk '{s+=$1} END {print s+0}')
   passed=$((passed+${p:-0})); failed=$((failed+${f:-0}))
 done
 echo "$passed passed, $failed failed"

@@ -81,11 +81,11 @@ Partial Public Module General
             Case eCredencial.Test
 
                 PrefijoColas = "_dev"
-                Return "Data Source=172.16.1.100,2433;Initial Catalog=torberio_queue;User Id=sa;Password=<password> "
+                Return "Data Source=" & If(ConfigurationManager.AppSettings("ServidorMQ"), "172.16.1.100,2433") & ";Initial Catalog=torberio_queue;User Id=sa;Password=<password> "
             Case Else
 
                 PrefijoColas = ""
-                Return "Data Source=172.16.1.3;Initial Catalog=torberio_queue;User Id=sa;Password=<password>"
+                Return "Data Source=" & If(ConfigurationManager.AppSettings("ServidorMQ"), "172.16.1.3") & ";Initial Catalog=torberio_queue;User Id=sa;Password=<password>"
 
         End Select
     End Function

@@ -85,4 +85,12 @@ Partial Public Class Man_Erp_Acceso_Edit
     Private IdAuditoria As Integer
     Private _Id_Registro As Integer
 
+    Public Property Id_Registro As Integer
+        Get
+            Return _Id_Registro
+        End Get
+        Set(value As Integer)
+            _Id_Registro = value
+        End Set
+    End Property
 End Class

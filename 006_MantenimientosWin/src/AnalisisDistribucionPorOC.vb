@@ -1,6 +1,7 @@
 Imports System.Data
 Imports System.Windows.Forms
 Imports System.Configuration
+Imports Configuration = System.Configuration
 
 Imports System.Drawing.Printing
 

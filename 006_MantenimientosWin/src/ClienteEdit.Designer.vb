@@ -2446,4 +2446,5 @@ Partial Class ClienteEdit
 
     End Sub
 
+    Private TB_Dist As DataTable
 End Class

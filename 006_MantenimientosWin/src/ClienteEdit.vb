@@ -154,4 +154,20 @@ Partial Public Class ClienteEdit
         InitializeComponent()
     End Sub
 
+    Public Property Id_Registro As Integer
+        Get
+            Return _Id_Registro
+        End Get
+        Set(value As Integer)
+            _Id_Registro = value
+        End Set
+    End Property
+
+    Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Close()
+    End Sub
+
+    Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles cmdSalir.Click
+        Me.Close()
+    End Sub
 End Class

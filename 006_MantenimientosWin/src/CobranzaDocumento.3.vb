@@ -12,59 +12,11 @@ Partial Public Class CobranzaDocumento
     ''' The payments table is supplied by the caller and bound to the grid, so rows added or merged
     ''' here stay in the caller's table.
     ''' </summary>
-    Public Property Tabla_FPV() As DataTable
-        Get
-            Return _Tabla_FPV
-        End Get
-        Set(ByVal value As DataTable)
-            _Tabla_FPV = value
-        End Set
-    End Property
 
-    Public Property Cambiar_FPV() As Boolean
-        Get
-            Return _Cambiar_FPV
-        End Get
-        Set(ByVal value As Boolean)
-            _Cambiar_FPV = value
-        End Set
-    End Property
 
-    Public Property Flag_Venta_Rapida() As Boolean
-        Get
-            Return _Flag_Venta_Rapida
-        End Get
-        Set(ByVal value As Boolean)
-            _Flag_Venta_Rapida = value
-        End Set
-    End Property
 
-    Public Property Tipo_Cambio() As Decimal
-        Get
-            Return _Tipo_Cambio
-        End Get
-        Set(ByVal value As Decimal)
-            _Tipo_Cambio = value
-        End Set
-    End Property
 
-    Public Property Flag_Separacion() As Boolean
-        Get
-            Return _Flag_Separacion
-        End Get
-        Set(ByVal value As Boolean)
-            _Flag_Separacion = value
-        End Set
-    End Property
 
-    Public Property Id() As Integer
-        Get
-            Return _id
-        End Get
-        Set(ByVal value As Integer)
-            _id = value
-        End Set
-    End Property
 
     ''' <summary>
     ''' Runs on Load; any exception is shown in an alert rather than propagated, which leaves the

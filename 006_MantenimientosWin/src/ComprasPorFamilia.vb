@@ -341,5 +341,7 @@ Partial Public Class ComprasPorFamilia
 
 #End Region
 
-
+    Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Close()
+    End Sub
 End Class

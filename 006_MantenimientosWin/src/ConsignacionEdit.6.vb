@@ -14,7 +14,6 @@ Imports DevExpress.XtraEditors
 Partial Public Class ConsignacionEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Codigo_documento As String
 
     Private Sub btnImportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportar.ItemClick
         Try

@@ -464,7 +464,7 @@ Public Class ConsignacionParametrosEdit
     ''' confirmation when the category table has any rows at all. Refusing restores "S" on the
     ''' selected brand.
     ''' </summary>
-    Private Sub chkCategoria_CheckedChanged(sender As Object, e As EventArgs) Handles chkCategoria.CheckedChanged, gcMarca.EmbeddedNavigator.Click
+    Private Sub chkCategoria_CheckedChanged(sender As Object, e As EventArgs) Handles chkCategoria.CheckedChanged
         If sender.checked = True Then
             gvPrincipal.GetRow(gvPrincipal.GetSelectedRows()(0))("porc_asegurado") = 0
 

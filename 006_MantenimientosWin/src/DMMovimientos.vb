@@ -73,8 +73,6 @@ Partial Public Class DMMovimientos
     ''' flag_interfaz is Nothing and idmodulo is 0 until a caller sets them after construction, so
     ''' code must not assume either has a value during InitializeComponent.
     ''' </summary>
-    Property flag_interfaz As String
-    Property idmodulo As Integer
 
     ''' <summary>
     ''' InitializeComponent must run before any control field is read, because every WithEvents

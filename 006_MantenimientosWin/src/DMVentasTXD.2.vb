@@ -11,7 +11,6 @@ Imports Utilitarios
 Partial Public Class DMVentasTXD
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property idmodulo As Integer
 
     Private Sub Con_ListaVentas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CargarDatos()

@@ -139,7 +139,7 @@ Public Class DescuentosPreferenciales2Edit
         Dim validacion As Boolean = False
 
         'valida marcas
-        If TB.Where(Function(row) IsDBNull(row("codigo_marca"))).Any Then
+        If TB.AsEnumerable.Where(Function(row) IsDBNull(row("codigo_marca"))).Any Then
             AlertControl1.Show(Me, "Denegado", "Falta ingresar marcas", "", My.Resources.problema)
             Return True
         End If
@@ -147,12 +147,12 @@ Public Class DescuentosPreferenciales2Edit
         Dim continuar = True
 
         'Valida que todas las marcas tengan ingresado un porcentaje
-        For Each row In TB
+        For Each row In TB.AsEnumerable
             ' A store whose percentage is 0 is expected to carry its discount in its categories
             ' instead.
             If Not IsDBNull(row("porc_descuento")) AndAlso row("porc_descuento") = 0 Then
                 'verificar que cada categoria tenga un %
-                For Each cat In TBCategorias.Where(Function(catRow) catRow("codigo_marca") = row("codigo_marca"))
+                For Each cat In TBCategorias.AsEnumerable.Where(Function(catRow) catRow("codigo_marca") = row("codigo_marca"))
                     If IsDBNull(cat("porc_descuento")) OrElse cat("porc_descuento") = 0 Then
                         'al menos una categoria debe tener %
                         Exit For
@@ -217,7 +217,7 @@ Public Class DescuentosPreferenciales2Edit
 
             ' Category rows are matched to their store by codigo_marca. Categories whose store has
             ' no row in TB are not sent.
-            For Each cat In TBCategorias.Where(Function(catRow) catRow("codigo_marca") = row("codigo_marca"))
+            For Each cat In TBCategorias.AsEnumerable.Where(Function(catRow) catRow("codigo_marca") = row("codigo_marca"))
                 Dim catBE = New DescuentosPreferenciales_BE.MarcaCategoriaBE
                 catBE.codigo_marca = cat("codigo_marca")
                 catBE.idcategoria = cat("idcategoria")
@@ -382,7 +382,7 @@ Public Class DescuentosPreferenciales2Edit
             For Each cat As DataRow In TBTmpCategorias.Rows
                 ' Categories already present are kept, so calling this again never duplicates a
                 ' store/category pair.
-                Dim marcaCat = TBCategorias.Where(Function(row) (row("CODIGO_MARCA") = codMarca And row("IDCATEGORIA") = cat("IDCATEGORIA"))).FirstOrDefault
+                Dim marcaCat = TBCategorias.AsEnumerable.Where(Function(row) (row("CODIGO_MARCA") = codMarca And row("IDCATEGORIA") = cat("IDCATEGORIA"))).FirstOrDefault
 
                 If IsNothing(marcaCat) Then
                     'agregar

@@ -1,4 +1,5 @@
 Imports System.Configuration
+Imports Configuration = System.Configuration
 Imports TelviZo.BusinessLogic
 Imports TelviZo.BusinessEntities
 Imports System

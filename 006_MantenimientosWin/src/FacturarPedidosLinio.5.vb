@@ -9,6 +9,7 @@ Imports System.Data.SqlClient
 Imports DevExpress.Utils.Menu
 Imports RabbitMQ
 Imports System.Configuration
+Imports Configuration = System.Configuration
 Imports Notificaciones
 Imports Utilitarios.ComprimirArchivo
 

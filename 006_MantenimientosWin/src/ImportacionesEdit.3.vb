@@ -4,7 +4,6 @@ Imports TelviZo
 Partial Public Class ImportacionesEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Id As Integer
 
     ''' <summary>
     ''' Fills the editors and grids for record Id. Any exception stops the remaining steps, so grids

@@ -17,7 +17,6 @@ Partial Public Class ImpresionEtiquetas
     Private TB As DataTable, TB_TMP As DataTable
     Private Flag_Productos As Boolean
 
-    Property idmodulo As Integer
 
     ''' <summary>
     ''' InitializeComponent creates every designer control, so any setup added here that touches a

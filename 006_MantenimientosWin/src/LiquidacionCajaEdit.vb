@@ -5,6 +5,7 @@ Imports TelviZo.BusinessLogic.Varios_BL
 Imports DevExpress.XtraReports.UI
 Imports System.IO
 Imports System.Configuration
+Imports Configuration = System.Configuration
 
 ''' <summary>
 ''' Settles a salesperson's distribution order into a cash box. Idregistro 0 opens a new settlement;

@@ -42,7 +42,6 @@ Partial Public Class ListaPrecioEdit
     Private _Id_Registro As Integer
     Private _idAuditoria As Integer
     Private _flag_maestro As Integer
-    Property idmodulo As Integer
 
     ''' <summary>
     ''' InitializeComponent creates the designer controls, so any setup touching them must come

@@ -8,7 +8,6 @@ Partial Public Class MaestroRepo
     ''' This is the store to show. Set it before the form loads, because the settings lookups use
     ''' it.
     ''' </summary>
-    Public Property idlocal As Integer
 
     Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
         Salir()

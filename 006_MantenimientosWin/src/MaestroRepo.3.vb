@@ -2,7 +2,6 @@ Imports TelviZo.BusinessLogic
 Partial Public Class MaestroRepo
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property idlocal As Integer
 
     Public Sub Grabar()
         Try

@@ -10,7 +10,6 @@ Partial Public Class MaestroRepo
 
 #End Region
 
-    Public Property idlocal As Integer
 
     Private Sub gvTemporadas_FocusedRowChanged(ByVal sender As Object, ByVal e As FocusedRowChangedEventArgs) Handles gvTemporadas.FocusedRowChanged
         If (Not gvTemporadas.GetRow(e.FocusedRowHandle) Is Nothing) Then

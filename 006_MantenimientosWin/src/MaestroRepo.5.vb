@@ -21,7 +21,7 @@ Partial Public Class MaestroRepo
             row("ok") = False
             ' A match ticks both the grid row and the assignment row, so later code can read
             ' either one's ok.
-            Dim r As DataRow = TBRepoCategorias.FirstOrDefault(Function(x) x("iditem_temporada") = pIdItem_Temporada _
+            Dim r As DataRow = TBRepoCategorias.AsEnumerable.FirstOrDefault(Function(x) x("iditem_temporada") = pIdItem_Temporada _
                                                                          AndAlso x("codigo_marca_producto") = pCodigo_Marca _
                                                                          AndAlso x("idlocal") = pIdLocal _
                                                                          AndAlso x("idcategoria") = row("idcategoria"))
@@ -127,7 +127,7 @@ Partial Public Class MaestroRepo
                 rtemp("ok") = False
             Next
 
-            For Each rtemp As DataRow In TBRepoTemp.Where(Function(dr) dr("iditem_temporada") = piditem_temporada)
+            For Each rtemp As DataRow In TBRepoTemp.AsEnumerable.Where(Function(dr) dr("iditem_temporada") = piditem_temporada)
                 rtemp.Delete()
             Next
 
@@ -269,7 +269,7 @@ Partial Public Class MaestroRepo
             Next
         Else
             ' pidCategoria must exist in TBCategorias.
-            Dim rcat As DataRow = TBCategorias.FirstOrDefault(Function(dr) dr("idcategoria") = pidCategoria)
+            Dim rcat As DataRow = TBCategorias.AsEnumerable.FirstOrDefault(Function(dr) dr("idcategoria") = pidCategoria)
             rcat("ok") = False
         End If
 
@@ -336,7 +336,7 @@ Partial Public Class MaestroRepo
             TBRepoCategorias.AcceptChanges()
         Else
             ' The lookup uses idlinea alone, across all categories, and takes the first match.
-            Dim rCategoria As DataRow = TBLineas.FirstOrDefault(Function(x) x("idlinea") = pIdLinea)
+            Dim rCategoria As DataRow = TBLineas.AsEnumerable.FirstOrDefault(Function(x) x("idlinea") = pIdLinea)
 
             If Not rCategoria Is Nothing Then
                 rCategoria("ok") = False

@@ -99,4 +99,12 @@ Partial Public Class Man_Documento_Edit
         InitializeComponent()
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
     End Sub
+    Public Property Id_Registro As String
+        Get
+            Return _Id_Registro
+        End Get
+        Set(value As String)
+            _Id_Registro = value
+        End Set
+    End Property
 End Class

@@ -50,7 +50,6 @@ Partial Public Class Man_Erp_Grupo_Edit
     Dim BE As New Erp_Grupo_BE
     Dim TB As New DataTable
     Dim IdAuditoria As Integer
-    Public Property Id_Registro As Integer
 
     ''' <summary>
     ''' InitializeComponent creates every control; until it runs the WithEvents fields are Nothing.

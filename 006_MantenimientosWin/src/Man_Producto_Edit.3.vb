@@ -4,7 +4,6 @@ Imports TelviZo.BusinessEntities
 Partial Public Class Man_Producto_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Codigo_padre As String
 
     Public Sub Grabar()
         Try

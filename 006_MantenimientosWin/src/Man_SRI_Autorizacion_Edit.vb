@@ -89,4 +89,44 @@ Partial Public Class Man_SRI_Autorizacion_Edit
         MyBase.Dispose(disposing)
     End Sub
 
+    Public Property Codigo_Documento As String
+        Get
+            Return _Codigo_Documento
+        End Get
+        Set(value As String)
+            _Codigo_Documento = value
+        End Set
+    End Property
+    Public Property Flag_Empresa As Boolean
+        Get
+            Return _Flag_Empresa
+        End Get
+        Set(value As Boolean)
+            _Flag_Empresa = value
+        End Set
+    End Property
+    Public Property Id_Registro As String
+        Get
+            Return _Id_Registro
+        End Get
+        Set(value As String)
+            _Id_Registro = value
+        End Set
+    End Property
+    Public Property Numero_Identidad As String
+        Get
+            Return _Numero_Identidad
+        End Get
+        Set(value As String)
+            _Numero_Identidad = value
+        End Set
+    End Property
+    Public Property Tipo_Identidad As String
+        Get
+            Return _Tipo_Identidad
+        End Get
+        Set(value As String)
+            _Tipo_Identidad = value
+        End Set
+    End Property
 End Class

@@ -2,6 +2,7 @@ Imports System.Windows.Forms
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports System.Configuration
+Imports Configuration = System.Configuration
 Imports DevExpress.XtraEditors.Repository
 Imports TelviZo.BusinessLogic
 Imports TelviZo.BusinessEntities

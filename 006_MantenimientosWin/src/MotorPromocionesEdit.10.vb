@@ -13,7 +13,6 @@ Imports System.Drawing.Printing
 Partial Public Class MotorPromocionesEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Id As Integer
 
     ''' <summary>
     ''' Imports combos and compares each imported row with TBCombo using only as many product codes

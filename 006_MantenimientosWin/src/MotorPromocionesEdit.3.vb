@@ -2,7 +2,6 @@ Partial Public Class MotorPromocionesEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
     'Filtros
-    Public Property Id As Integer
 
     Public Sub inicio()
         Try

@@ -7,7 +7,6 @@ Partial Public Class MotorPromocionesEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
 
-    Public Property Id As Integer
 
     ''' <summary>
     ''' Needs BE, BL and every list table (seasons, product types, branches, categories, lines,

@@ -12,7 +12,6 @@ Partial Public Class MotorPromocionesEdit
 
 #Region "Declaraciones"
 
-    Public Property Id As Integer
 #End Region
 
     '------------------------------------------------------------------------

@@ -155,7 +155,6 @@ Partial Public Class MotorPromocionesEdit
     End Sub
 
 
-    Public Property Id As Integer
 
 
     Private Sub btnNuevoCombo_Click(sender As Object, e As EventArgs) Handles btnNuevoCombo.Click

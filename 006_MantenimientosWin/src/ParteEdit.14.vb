@@ -4,7 +4,6 @@ Imports TelviZo.BusinessLogic
 Partial Public Class ParteEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Codigo_Documento As String
 
     Private Sub btnImportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportar.ItemClick
 

@@ -4,7 +4,6 @@ Imports TelviZo.BusinessEntities
 Partial Public Class ParteEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property origenForm As Integer
 
 #Region "Propiedades"
 

@@ -6,12 +6,6 @@ Imports DevExpress.XtraEditors.DXErrorProvider
 Partial Public Class ParteEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property IDOT As Int32
-    Public Property Padre As Object
-    Public Property idalmacen As Int32
-    Public Property origenForm As Integer
-    Public Property idreposicion As Int32
-    Public Property TBDetReposicion As DataTable
     ''' <summary>
     ''' The value is stored as Int32, so the string is converted on each set and get. A non-numeric
     ''' string fails on assignment.

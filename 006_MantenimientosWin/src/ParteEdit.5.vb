@@ -5,11 +5,7 @@ Imports TelviZo.BusinessLogic
 Partial Public Class ParteEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Idmodulo As String
-    Public Property IdOrdenDistribucion As Integer
 
-    Public Property IdRegistro As Integer
-    Public Property Codigo_Documento As String
 
     Public Sub validaControles()
         ' Idmodulo is a String here, so this test depends on the value converting to a number.

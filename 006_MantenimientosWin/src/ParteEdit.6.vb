@@ -4,10 +4,6 @@ Imports TelviZo.BusinessLogic
 Partial Public Class ParteEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property idalmacen As Integer
-    Public Property Flag_consignacion As String
-    Public Property FlagCambioCodigo As Boolean
-    Public Property Codigo_Documento As String
 
 
     Sub Producto()

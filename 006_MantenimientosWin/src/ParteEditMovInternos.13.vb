@@ -6,12 +6,7 @@ Partial Public Class ParteEditMovInternos
 
 #Region "Declaraciones"
 
-    Public Property Idmodulo As String
-    Public Property IdRegistro As Integer
-    Public Property Codigo_Documento As String
 
-    Public Property IdOrden As Integer
-    Public Property IdRequerimiento As Integer
 
 #End Region
 

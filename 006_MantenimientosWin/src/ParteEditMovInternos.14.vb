@@ -7,7 +7,6 @@ Partial Public Class ParteEditMovInternos
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "Variables Globales"
-    Public Property Codigo_Documento As String
 #End Region
 
     Private Sub btnImportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportar.ItemClick

@@ -10,14 +10,8 @@ Imports SPM.Win.Extension
 Partial Public Class ParteEditMovInternos
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property IDOT As Integer
-    Public Property Padre As Object
 
-    Property idalmacen As Integer
-    Property origenForm As Integer
 
-    Property idreposicion As Integer
-    Property TBDetReposicion As DataTable
 
     Public Property Idmodulo As String
         Get

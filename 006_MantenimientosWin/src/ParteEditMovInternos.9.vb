@@ -5,7 +5,6 @@ Imports TelviZo.BusinessEntities
 Partial Public Class ParteEditMovInternos
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Codigo_Documento As String
 
     Sub voucher()
 

@@ -9,12 +9,7 @@ Imports Reportes.Win
 Partial Public Class ParteEditMovInternos_BK
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Idmodulo As String
-    Public Property IdRegistro As Integer
-    Public Property Codigo_Documento As String
 
-    Public Property IdOrden As Integer
-    Public Property IdRequerimiento As Integer
 
     ''' <summary>
     ''' Returns the image of an empty Firmas_BE unless the credential is Ventas and the form's

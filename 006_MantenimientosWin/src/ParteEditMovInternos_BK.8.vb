@@ -87,9 +87,7 @@ Partial Public Class ParteEditMovInternos_BK
         Return rpta
     End Function
 
-    Public Property FlagCambioCodigo As Boolean
 
-    Property Codigo_Documento As String
 
     Public Sub voucher()
 

@@ -8,6 +8,7 @@ Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
 Imports DevExpress.XtraGrid.Views.Grid
 Imports System.Configuration
+Imports Configuration = System.Configuration
 
 Partial Public Class ParteEditMovInternos_BK
     Inherits DevExpress.XtraEditors.XtraForm

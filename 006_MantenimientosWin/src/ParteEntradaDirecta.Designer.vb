@@ -1652,4 +1652,8 @@ Partial Class ParteEntradaDirecta
         Me.ResumeLayout(False)
 
     End Sub
+    Private components As System.ComponentModel.IContainer
+    Private Filtro As String
+    Private Msje_Error As String
+    Private TB As DataTable
 End Class

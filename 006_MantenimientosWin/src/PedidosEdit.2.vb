@@ -1,8 +1,6 @@
 Partial Public Class PedidosEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property flagClonar As Boolean
-    Public Property padreOnline As PedidosOnline
     Private Sub cboAuxiliar_Actualizado(ByVal Valor As String) Handles cboAuxiliar.Actualizado
         ' Locals are reloaded whenever a party code is set, for new and existing orders alike; an
         ' empty code leaves the current list in place.

@@ -5,8 +5,6 @@ Partial Public Class PlanListaRowData
     ''' IdPlan and NroFase must be set before the form is shown, because Load starts the query with
     ''' them.
     ''' </summary>
-    Public Property NroFase As Integer
-    Public Property IdPlan As Integer
 
     ''' <summary>
     ''' INICIO

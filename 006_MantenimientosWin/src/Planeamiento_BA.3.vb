@@ -15,16 +15,6 @@ Partial Public Class Planeamiento_BA
 
 #Region "Propiedades"
 
-    Public Property esImportacionDesdeExcel As String
-    Public Property codigo_marca As String
-    Public Property marca As String
-    Public Property EsEdicion As String
-    Public Property tipoEdicion As String
-    Public Property tipoEdicionBrandManager As String
-    Public Property NroFase As Integer
-    Public Property IdPlan As Integer
-    Public Property Roles As String
-    Public Property idEliminadas As String
     Public Property TBDetalle() As DataTable
 
 #End Region

@@ -13,6 +13,7 @@ Public Module Inicio
     Public Sub Main()
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
+        AjustesEscribibles.Instalar()
         General.CredencialSistema = [Enum].Parse(GetType(General.eCredencial), ConfigurationManager.AppSettings("CredencialSistema"))
         General.TB_Estados = Estado_BL.Listar_Todos()
         General.TB_Acceso = UsuarioBL.Listar_Accesos(ConfigurationManager.AppSettings("usuario_id"))

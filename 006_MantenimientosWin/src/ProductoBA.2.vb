@@ -10,32 +10,10 @@ Imports TelviZo.BusinessEntities.Definiciones
 Partial Public Class ProductoBA
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property BE As Producto_BE
-    Public Property TBCodigos As DataTable            'TABLA CON TOS LOS CODIGOS DE LOS PRODUCTOS
-    Public Property idplanBA As Integer               'TRAIDA DEL FORMULARIO DE PLANIFICACION PARA SER GUARDADO EN EL MAESTRO DE PRODUCTOS
-    Public Property Categoria As String               'CATEGORIA DEL PRODUCTO A GRABAR, RECIBE EL DATO PQ ES HEREDADO DEL PRODUCTO BUSCADOR
-    Public Property subCategoria As String            'AL IGUAL QUE EN LA CATEGORIA 
-    Public Property linea As String                   'AL IGUAL QUE EN LA CATEGORIA
-    Public Property sublinea As String                'AL IGUAL QUE EN LA CATEGORIA
-    Public Property temporada As String               'AL IGUAL QUE EN LA CATEGORIA
-    Public Property marca As String                   'Lista la marca de productos      
-    Public Property pvp_publico As String                   'PVP del producto
-    Public Property coleccion As String                   'Coleccion del producto
-    Public Property modelo As String
-    Public Property canal As String                   'Canal del producto
-    Public Property nombre_estilo As String                   'Nombre del estilo del producto
-    Public Property raya_print_solido As String                   'Raya del producto
-    Public Property descripcion As String                      'Descripcion del producto
-    Public Property material As String                   'Material del producto
-    Public Property Color As String                   'Color del producto
     Public Property ColorOriginal As String           'SE USA PARA SABER EL PADRE CUANDO UNO SE HACE COPIA DE OTRO
     Public Property LineaOriginal As String           'SE USA PARA SABER EL PADRE CUANDO UNO SE HACE COPIA DE OTRO
     Public Property EstiloOriginal As String          'SE USA PARA SABER EL PADRE CUANDO UNO SE HACE COPIA DE OTRO
-    Public Property talla As String                   'Talla del producto
-    Public Property Roles As String                   'Rol del producto
     Public Property drowEdit As DataRow               'fila del grid que se va modificar.
-    Public Property idEliminadas As String            'Almacena los id eliminados.
-    Public Property EsInicio As String
 
     Public Property Codigo_padre() As String
         Get

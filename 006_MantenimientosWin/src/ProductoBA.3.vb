@@ -6,19 +6,8 @@ Partial Public Class ProductoBA
     Inherits DevExpress.XtraEditors.XtraForm
 
 
-    Public Property TBCodigos As DataTable
-    Public Property idplanBA As Integer
-    Public Property coleccion As String
-    Public Property nombre_estilo As String
-    Public Property raya_print_solido As String
-    Public Property descripcion As String
 
-    Public Property ColorOriginal As String
-    Public Property LineaOriginal As String
-    Public Property EstiloOriginal As String
 
-    Public Property drowEdit As DataRow
-    Public Property EsInicio As String
 
     Public Sub Inicio()
 

@@ -5,22 +5,6 @@ Imports System.Data
 Partial Public Class ProductoBA
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Property TBCodigos As DataTable
-    Property linea As String
-    Property sublinea As String
-    Property temporada As String
-    Property marca As String
-    Property coleccion As String
-    Property canal As String
-    Property nombre_estilo As String
-    Property raya_print_solido As String
-    Property descripcion As String
-    Property material As String
-    Property ColorOriginal As String
-    Property LineaOriginal As String
-    Property EstiloOriginal As String
-    Property drowEdit As System.Data.DataRow
-    Property idEliminadas As String
 
     Public Sub Grabar()
         Try

@@ -149,15 +149,11 @@ Partial Public Class ProductoBA
     ''' <summary>
     ''' These three are Private, so only this class can set them, and each starts as Nothing.
     ''' </summary>
-    Private Property ColorOriginal As String
-    Private Property LineaOriginal As String
-    Private Property EstiloOriginal As String
     Public Property talla As String
     Public Property Roles As String
     ''' <summary>
     ''' drowEdit stays Nothing until a row is assigned, so check it before reading any field.
     ''' </summary>
-    Private Property drowEdit() As DataRow
     Public Property idEliminadas() As String
 
     ''' <summary>

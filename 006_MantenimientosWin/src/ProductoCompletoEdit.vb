@@ -67,4 +67,20 @@ Partial Public Class ProductoCompletoEdit
         MyBase.Dispose(disposing)
     End Sub
 
+    Public Property Id_Registro As String
+        Get
+            Return _Id_Registro
+        End Get
+        Set(value As String)
+            _Id_Registro = value
+        End Set
+    End Property
+
+    Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Close()
+    End Sub
+
+    Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles cmdSalir.Click
+        Me.Close()
+    End Sub
 End Class

@@ -10,7 +10,6 @@ Imports DevExpress.XtraPrinting
 Partial Public Class ProductoEdit_talraDor
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Codigo_padre As String
 
 
     Sub Grabar()

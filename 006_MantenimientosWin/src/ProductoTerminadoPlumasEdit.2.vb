@@ -375,4 +375,6 @@ Partial Public Class ProductoTerminadoPlumasEdit
         End Try
     End Sub
 
+    Private BECaract1 As Producto_BE.CaracteristicasBE
+    Private BEHijos As Producto_BE.HijosBE
 End Class

@@ -102,4 +102,16 @@ Partial Public Class ProductosOC
 
     Private _idAlmacen As Integer
 
+    Public Property TBCC As DataTable
+        Get
+            Return _TBCC
+        End Get
+        Set(value As DataTable)
+            _TBCC = value
+        End Set
+    End Property
+
+    Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Close()
+    End Sub
 End Class

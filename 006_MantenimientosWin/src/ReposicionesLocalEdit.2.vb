@@ -1,24 +1,11 @@
 Partial Public Class ReposicionesLocalEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property TBLocal As DataTable
 
-    Public Property idlocal() As Integer
-    Public Property local() As String
-    Public Property idsucursal() As Integer
-    Public Property idpersona As Integer
     ''' <summary>
     ''' Unlike the other numeric settings, cubicaje is a Decimal, so it can hold a fractional
     ''' capacity.
     ''' </summary>
-    Public Property cubicaje As Decimal
-    Public Property idalmacen As Integer
-    Public Property prioridad As Integer
-    Public Property curva_minima As Integer
-    Public Property curva_maxima As Integer
-    Public Property idempresa() As Integer
-    Public Property flag_nuevo As Boolean
-    Public Property abreviado() As String
 
     ''' <summary>
     ''' Closing from the toolbar and from the button both go through Salir, so the two ways out

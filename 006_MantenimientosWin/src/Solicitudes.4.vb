@@ -5,7 +5,6 @@ Imports TelviZo.BusinessLogic
 Partial Public Class Solicitudes
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Idmodulo As Integer
 
     Public Sub validaUsuario()
         Try

@@ -513,4 +513,5 @@ Partial Class SolicitudesRecepcion_xxx
         InitializeComponentPart5()
         InitializeComponentPart6()
     End Sub
+    Private components As System.ComponentModel.IContainer
 End Class

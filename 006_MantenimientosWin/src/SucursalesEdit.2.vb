@@ -9,7 +9,6 @@ Partial Public Class SucursalesEdit
     ''' <summary>
     ''' This auto-implemented property reads as 0 until the caller sets it.
     ''' </summary>
-    Public Property idModulo As Integer
 
     ''' <summary>
     ''' Id stores and returns the value unchanged, with no validation. An Id that was never set

@@ -124,4 +124,7 @@ Partial Public Class SucursalesEdit
         MyBase.Dispose(disposing)
     End Sub
 
+    Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Close()
+    End Sub
 End Class

@@ -11,7 +11,7 @@ Partial Public Class Tran_Compensacion_No_Registrado
     Public Property IdPersona As Integer
     Public Property Tipo_Persona As Integer
     Public Property Anio As Integer
-    Public Property BE As Compensacion_BE.DetalleBE
+    Public Property BE As New Compensacion_BE.DetalleBE
     Public Property Ingreso_Egreso As String
     Private Sub Tran_VentaRapida_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicio()

@@ -74,6 +74,5 @@ Partial Public Class Tran_Compensacion_No_Registrado
     ''' <summary>
     ''' Each form instance starts with its own new DetalleBE.
     ''' </summary>
-    Private _BE As New DetalleBE
 #End Region
 End Class

@@ -245,7 +245,5 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
 #End Region
 
 #Region "Propiedades"
-    Public Property Codigo_Movimiento_Caja As Integer
-    Public Property Pendiente As Decimal
 #End Region
 End Class

@@ -11,7 +11,6 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
 
 #Region "Variables"
 
-    Public Property Codigo_Movimiento_Caja As Integer
 
 #End Region
 

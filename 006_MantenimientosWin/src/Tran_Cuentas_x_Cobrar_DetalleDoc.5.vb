@@ -4,7 +4,6 @@ Imports TelviZo.BusinessLogic
 Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Codigo_Movimiento_Caja As Integer
 
     ''' <summary>
     ''' Recomputes payment totals first so SCambio is current. Only one change row ("000") is kept:

@@ -3,14 +3,6 @@ Imports TelviZo.BusinessEntities
 Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Id_Registro() As Integer
-        Get
-            Return _Id_Registro
-        End Get
-        Set(ByVal value As Integer)
-            _Id_Registro = value
-        End Set
-    End Property
 
     Public Sub Inicio()
         Try

@@ -205,4 +205,20 @@ Partial Public Class Tran_Documento_Recepcion_Compra_Edit
     Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents cbDetraccion As DevExpress.XtraEditors.LookUpEdit
 
+    Public Property Codigo_Programacion As Integer
+        Get
+            Return _Codigo_Programacion
+        End Get
+        Set(value As Integer)
+            _Codigo_Programacion = value
+        End Set
+    End Property
+    Public Property Id_Registro As Integer
+        Get
+            Return _Id_Registro
+        End Get
+        Set(value As Integer)
+            _Id_Registro = value
+        End Set
+    End Property
 End Class

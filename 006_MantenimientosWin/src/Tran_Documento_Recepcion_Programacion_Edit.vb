@@ -53,12 +53,9 @@ Partial Public Class Tran_Documento_Recepcion_Programacion_Edit
     ''' Id_Registro holds 0 until a caller sets it, so a caller that needs a specific record must
     ''' set it before that record is read.
     ''' </summary>
-    Public Property Id_Registro() As Integer
     ''' <summary>
     ''' Both flags default to False until a caller sets them.
     ''' </summary>
-    Public Property Flag_Rechazado As Boolean
-    Public Property Flag_Recepcion As Boolean
 
     ''' <summary>
     ''' InitializeComponent must run before any control is used, because every WithEvents field

@@ -140,4 +140,5 @@ Partial Class Tran_Documento_Recepcion_Programacion_Registrado_Edit
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents repositoryItemCheckEdit4 As New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
 End Class

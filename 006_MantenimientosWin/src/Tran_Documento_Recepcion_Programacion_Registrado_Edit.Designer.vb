@@ -484,4 +484,5 @@ Partial Class Tran_Documento_Recepcion_Programacion_Registrado_Edit
         Me.InitializeComponentPart5()
     End Sub
  
+    Private components As System.ComponentModel.IContainer
 End Class

@@ -5,7 +5,6 @@ Imports Utilitarios
 Partial Public Class Tran_Documento_Venta
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property flag_registroVentas As Boolean
 
     Public Property Codigo_documento() As String
         Get

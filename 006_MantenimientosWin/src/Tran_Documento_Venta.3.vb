@@ -18,7 +18,6 @@ Imports System.Configuration
 Partial Public Class Tran_Documento_Venta
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Codigo_documento As String
 
     ''' <summary>
     ''' The grid is rebound only when no error occurred, so on failure the previous rows stay

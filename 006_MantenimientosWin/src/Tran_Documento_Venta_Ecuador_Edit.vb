@@ -171,4 +171,12 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
         InitializeComponent()
     End Sub
 
+    Public Property Id_Registro As Int32
+        Get
+            Return _Id_Registro
+        End Get
+        Set(value As Int32)
+            _Id_Registro = value
+        End Set
+    End Property
 End Class

@@ -19,9 +19,6 @@ Partial Public Class Tran_Documento_Venta_Edit
 
 #Region "Parámetros"
 
-    Public Property Numero_serie As Integer
-    Public Property Codigo_documento As String
-    Public Property Id_Registro As Integer
 
 #End Region
 

@@ -5,8 +5,6 @@ Imports DevExpress.XtraEditors.Repository
 Partial Public Class Tran_Documento_Venta_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Flag_consignacion As String
-    Public Property Codigo_documento As String
 
     Sub Actualizar_Labels()
         Try

@@ -4,8 +4,6 @@ Imports TelviZo.BusinessLogic
 Partial Public Class Tran_Documento_Venta_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Flag_consignacion As String
-    Public Property Detalles As DataTable
 
     Public Sub Grabar_Venta()
         BE.IdTransaccion = _Id_Registro

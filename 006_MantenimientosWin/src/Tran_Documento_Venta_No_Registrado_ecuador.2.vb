@@ -14,7 +14,7 @@ Partial Public Class Tran_Documento_Venta_No_Registrado_ecuador
     Public Property Anio As Integer
     Public Property Incluye As String
     Public Property Glosa As String
-    Public Property BE As TelviZo.BusinessEntities.Documento_Transaccion_BE.DetalleBE
+    Public Property BE As New TelviZo.BusinessEntities.Documento_Transaccion_BE.DetalleBE
 
     ''' <summary>
     ''' This holds the customer id used to filter the purchase history. A value of 0 is passed

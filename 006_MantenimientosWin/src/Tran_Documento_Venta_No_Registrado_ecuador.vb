@@ -70,7 +70,6 @@ Partial Public Class Tran_Documento_Venta_No_Registrado_ecuador
     ''' VB runs field initializers before the constructor body, so this instance exists before
     ''' InitializeComponent and each form gets its own.
     ''' </summary>
-    Private _BE As New Documento_Transaccion_BE.DetalleBE
     Private _idCliente As Integer
 
     ''' <summary>

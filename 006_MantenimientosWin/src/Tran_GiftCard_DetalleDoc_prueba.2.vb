@@ -7,7 +7,6 @@ Imports System.Configuration.ConfigurationManager
 Partial Public Class Tran_GiftCard_DetalleDoc_prueba
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property TBTarjeta As DataTable
 
     Private Sub Tran_VentaRapida_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Cargar_Datos()

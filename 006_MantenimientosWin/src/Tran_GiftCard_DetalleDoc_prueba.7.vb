@@ -36,7 +36,6 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
     'Tabla de FPV
 
 
-    Public Property TBTarjeta As DataTable
 
 #Region "Forma de Pago Venta"
     ''' <summary>

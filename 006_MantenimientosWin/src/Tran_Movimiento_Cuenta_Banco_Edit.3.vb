@@ -11,32 +11,8 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "Propiedades"
-    Property Codigo_Banco() As String
-        Get
-            Return _Codigo_Banco
-        End Get
-        Set(la As String)
-            Me._Codigo_Banco = la
-        End Set
-    End Property
 
-    Property Cuenta_Banco() As String
-        Get
-            Return _Cuenta_Banco
-        End Get
-        Set(la As String)
-            Me._Cuenta_Banco = la
-        End Set
-    End Property
 
-    Property Ingreso_Egreso() As String
-        Get
-            Return _Ingreso_Egreso
-        End Get
-        Set(la As String)
-            Me._Ingreso_Egreso = la
-        End Set
-    End Property
 
 #End Region
 

@@ -86,4 +86,52 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_No_Registrado
         MyBase.Dispose(disposing)
     End Sub
 
+    Public Property BE As Movimiento_Cuenta_Banco_BE.DetalleBE
+        Get
+            Return _BE
+        End Get
+        Set(value As Movimiento_Cuenta_Banco_BE.DetalleBE)
+            _BE = value
+        End Set
+    End Property
+    Public Property Fecha As Date
+        Get
+            Return _Fecha
+        End Get
+        Set(value As Date)
+            _Fecha = value
+        End Set
+    End Property
+    Public Property Glosa As String
+        Get
+            Return _Glosa
+        End Get
+        Set(value As String)
+            _Glosa = value
+        End Set
+    End Property
+    Public Property IdPersona As Integer
+        Get
+            Return _IdPersona
+        End Get
+        Set(value As Integer)
+            _IdPersona = value
+        End Set
+    End Property
+    Public Property Ingreso_Egreso As String
+        Get
+            Return _Ingreso_Egreso
+        End Get
+        Set(value As String)
+            _Ingreso_Egreso = value
+        End Set
+    End Property
+    Public Property Tipo_Persona As Integer
+        Get
+            Return _Tipo_Persona
+        End Get
+        Set(value As Integer)
+            _Tipo_Persona = value
+        End Set
+    End Property
 End Class

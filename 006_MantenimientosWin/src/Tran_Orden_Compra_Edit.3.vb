@@ -14,9 +14,7 @@ Imports SPM
 Partial Public Class Tran_Orden_Compra_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property CentroCosto As DataTable
 
-    Public Property Cuenta_contable As String
 
 
     ''' <summary>

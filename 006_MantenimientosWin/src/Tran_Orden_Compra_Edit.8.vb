@@ -14,15 +14,6 @@ Partial Public Class Tran_Orden_Compra_Edit
 
 #Region "Propiedades"
 
-    Public Property Padre As Tran_Orden_Compra
-    Public Property Id_Registro As Integer
-        Get
-            Return _Id_Registro
-        End Get
-        Set(ByVal value As Integer)
-            _Id_Registro = value
-        End Set
-    End Property
 
 #End Region
 

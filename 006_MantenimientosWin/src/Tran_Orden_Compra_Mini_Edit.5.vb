@@ -186,7 +186,7 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
             Dim GUID As New Guid("0006F03A-0000-0000-C000-000000000046")
             ' The object created from this CLSID is cast to Outlook's Application, so printing
             ' needs Outlook installed. Any creation failure goes to the Catch below.
-            Dim App As Microsoft.Office.Interop.Outlook.Application = CType(Activator.CreateInstance(System.Runtime.InteropServices.Marshal.GetTypeFromCLSID(GUID)), Microsoft.Office.Interop.Outlook.Application)
+            Dim App As Microsoft.Office.Interop.Outlook.Application = New Microsoft.Office.Interop.Outlook.Application()
             Dim emailItem As Microsoft.Office.Interop.Outlook.MailItem = App.CreateItem(Microsoft.Office.Interop.Outlook.OlItemType.olMailItem)
             ' The recipient comes from the supplier lookup row, not from the contact table used in
             ' the report.

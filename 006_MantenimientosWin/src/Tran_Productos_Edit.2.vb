@@ -9,7 +9,6 @@ Partial Public Class Tran_Productos_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 
     Public Property TBCC As DataTable
-    Public Property flag_partida_obra As String
 
     Public Property Valida_acuerdo As Boolean
 

@@ -25,17 +25,6 @@ Partial Public Class Tran_Productos_Edit
 
 #Region "PROPIEDADES DEL FORM PARA"
 
-    Property Tipo_compra As Int32
-    Property CentroCosto As DataTable
-    Property Cuenta_contable As String
-    Property Centro_costo As String
-    Property Codigo_almacen As String
-    Property Fecha_entrega As Date
-    Property FilasCC As DataRow()
-    Property Filtro_busqueda As String
-    Property Codigo_moneda As String
-    Property Filas As DataRow()
-    Property IdProveedor As Int32
 
 #End Region
 

@@ -155,7 +155,7 @@ Partial Public Class Tran_Proforma_Edit
 
                     'enviar por correo electronico la colicitud de proforma
                     Dim imp As Type = System.Runtime.InteropServices.Marshal.GetTypeFromCLSID(New Guid("0006F03A-0000-0000-C000-000000000046"))
-                    Dim outlookApp As Outlook.Application = DirectCast(Activator.CreateInstance(imp), Outlook.Application)
+                    Dim outlookApp As Outlook.Application = New Outlook.Application()
 
                     ' create the new Outlook message
                     Dim mail As Outlook.MailItem = DirectCast(outlookApp.CreateItem(Outlook.OlItemType.olMailItem), Outlook.MailItem)

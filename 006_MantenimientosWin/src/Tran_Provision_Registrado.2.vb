@@ -148,4 +148,6 @@ Partial Public Class Tran_Provision_Registrado
         Actualizar()
     End Sub
 
+    Private _Fecha As Date
+    Private _Programa As ePrograma
 End Class

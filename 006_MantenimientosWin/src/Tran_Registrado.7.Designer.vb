@@ -363,4 +363,5 @@ Partial Class Tran_Registrado
         Me.BandedGridView2.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.CellFocus
     End Sub
 
+    Friend WithEvents RepositoryItemButtonEdit1 As New DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
 End Class

@@ -82,7 +82,6 @@ Partial Public Class Tran_Requerimiento_Kardex_TRF
     ''' IdModulo defaults to 0 until it is set, and being Private it can only be set from within
     ''' this class.
     ''' </summary>
-    Private Property IdModulo As Integer
 
     ''' <summary>
     ''' InitializeComponent must run before any WithEvents field is used, because every control

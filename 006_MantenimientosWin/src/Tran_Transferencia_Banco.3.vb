@@ -9,7 +9,6 @@ Imports TelviZo.BusinessLogic
 Partial Public Class Tran_Transferencia_Banco
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Transferencia_cheques As Boolean
     Public Sub Valida_Usuario()
         Try
 

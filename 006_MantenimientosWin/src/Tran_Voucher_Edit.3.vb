@@ -12,7 +12,6 @@ Imports System.Data.OleDb
 Partial Public Class Tran_Voucher_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Codigo_Libro As String
     ''' <summary>
     ''' Adds up the detail lines into debit and credit totals for each currency. Lines whose dh is
     ''' neither "D" nor "H" are left out of every total. For example, D 150.00 and H 100.00 in soles

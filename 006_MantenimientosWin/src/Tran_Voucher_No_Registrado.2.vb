@@ -6,7 +6,7 @@ Partial Public Class Tran_Voucher_No_Registrado
 
     Private WithEvents DigitalBackgroundLayerComponent1 As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent
 
-    Public Property BE As Voucher_BE.DetalleBE
+    Public Property BE As New Voucher_BE.DetalleBE
     Public Property Fecha As Date
     Public Property Tipo_Cambio As Decimal
     Public Property Glosa As String

@@ -70,12 +70,6 @@ Partial Public Class Tran_Voucher_No_Registrado
     Friend WithEvents busAnexo As UC_Buscador_Nuevo
 
     ''' <summary>
-    ''' The field initializer runs before the constructor body, so _BE already exists while
-    ''' InitializeComponent runs and is never Nothing on a new form.
-    ''' </summary>
-    Private _BE As Voucher_BE.DetalleBE = New Voucher_BE.DetalleBE
-
-    ''' <summary>
     ''' Every control field below stays Nothing until InitializeComponent returns, so no code may
     ''' touch them earlier.
     ''' </summary>

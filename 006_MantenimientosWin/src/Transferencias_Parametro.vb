@@ -95,4 +95,8 @@ Partial Public Class Transferencias_Parametro
     Public Sub New()
         InitializeComponent()
     End Sub
+
+    Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Close()
+    End Sub
 End Class

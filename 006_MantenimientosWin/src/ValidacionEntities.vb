@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Person fields and company fields share this one shape; any that are not filled stay Nothing.
 ''' </summary>
-Public Class Data
+Public Class DatosValidacion
     Public Property dni As String
     Public Property nombres As String
     Public Property apellidoPaterno As String
@@ -23,5 +23,5 @@ Public Class Validacion
     ''' <summary>
     ''' Stays Nothing until assigned, so check it before reading.
     ''' </summary>
-    Public Property data As Data
+    Public Property data As DatosValidacion
 End Class

@@ -77,9 +77,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
         End Set
     End Property
 
-    Public Property tipo_doc_Ref As String
 
-    Public Property serie_Ref As String
 
     Public Property Codigo_Doc() As String
         Get

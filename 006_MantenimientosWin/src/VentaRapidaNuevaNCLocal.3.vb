@@ -7,7 +7,6 @@ Imports SPM
 Partial Public Class VentaRapidaNuevaNCLocal
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Property Idtransaccion As Integer
 
     Sub Validar_TouchPanel()
         Dim flag_touch_panel As Boolean = ConfigurationManager.AppSettings("flag_touch_panel")

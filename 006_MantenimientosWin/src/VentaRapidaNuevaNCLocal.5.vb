@@ -7,18 +7,11 @@ Imports Utilitarios
 Partial Public Class VentaRapidaNuevaNCLocal
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property serie_Ref() As String
-
-    Public Property Origen_NC() As String
-
-    Public Property Idtransaccion As Integer
-
-    Public Property Flag_Padre As String
 
 
-    Public Property Documento_Ref As String
-    Public Property Codigo_Documento_Ref As String
-    Public Property Codigo_Doc As String
+
+
+
     ''' <summary>
     ''' Saves the credit note for the earlier sale, then adjusts loyalty points, optionally issues a
     ''' replacement document, and at concession branches reverses the collection ticket. Me.Tag

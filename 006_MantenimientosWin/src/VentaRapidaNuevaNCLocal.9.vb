@@ -7,11 +7,6 @@ Imports DevExpress.XtraEditors.Repository
 Partial Public Class VentaRapidaNuevaNCLocal
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property Flag_Origen_NC As String
-    Public Property Origen_NC As String
-    Public Property Idtransaccion As Integer
-    Public Property Flag_Padre As String
-    Public Property Documento_Ref As String
     Private Sub rgTipoNotaCredito_EditValueChanged(sender As Object, e As EventArgs) Handles rgTipoNotaCredito.EditValueChanged
 
         If rgTipoNotaCredito.EditValue = 4 Then 'IGUAL PADRE

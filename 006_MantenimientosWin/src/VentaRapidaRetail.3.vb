@@ -14,25 +14,7 @@ Partial Public Class VentaRapidaRetail
     Inherits DevExpress.XtraEditors.XtraForm
 
 #Region "Atributos"
-    Public Property BEParametrosPuntos As ParametrosPuntos_BE
-    Public Property TBFormaPagoVenta As DataTable
-    Public Property TBPuntosSucursales As DataTable
-    Public Property TBPromociones As DataTable
-    Public Property TBTarjeta As DataTable
-    Public Property TBLiquidaciones As DataTable
-    Public Property codigo_marca_sucursal As Integer
 
-    Public Property TBValesAutomaticos As DataTable
-    Public Property TBValesXAplicar As DataTable
-    Public Property TBValesXAplicarCategoria As DataTable
-    Public Property TBValesXAplicarTemporada As DataTable
-    Public Property vale_prom_id As Integer
-    Public Property IdModulo() As Integer
-    Public Property vale_prom_porc As Decimal
-    Public Property vale_prom_activo As Boolean
-    Public Property vale_prom_aplicado As Boolean
-    Public Property vale_prom_cupon As String
-    Public Property TBAnalizadoHD As DataTable
 #End Region
 
 #Region "Metodos Formulario"

@@ -20,10 +20,7 @@ Partial Public Class VentaRapidaRetail
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''---
-    Public Property TBValesAutomaticos As DataTable
-    Public Property TBValesXAplicar As DataTable
 
-    Public Property BEParametrosPuntos As ParametrosPuntos_BE
 
     ''' <summary>
     ''' Prepares the quick-sale screen. Survey and promotion state is reset, branch, tax and rate

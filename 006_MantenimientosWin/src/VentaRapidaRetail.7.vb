@@ -9,6 +9,7 @@ Imports TelviZo.SharedEntities.Converters
 Imports TelviZo.SharedEntities.Extensions
 Imports Google.Apis.Drive.v3.Data
 Imports System.Configuration
+Imports Configuration = System.Configuration
 Imports System.Drawing
 Imports System.Drawing.Image
 Imports System.Threading.Thread

@@ -131,25 +131,16 @@ Partial Public Class VentaRapidaRetail
 
     '----------- DESCUENTOS PREFERENCIALES ----------------
 
-    Dim vale_pc As String
-    Dim nroVales As Integer
     ''' <summary>
     ''' Voucher amounts and percentages start at 0 until a voucher is applied.
     ''' </summary>
-    Dim importe_vale As Decimal
-    Dim importe_vale_pc As Decimal
-    Dim porc_vale As Decimal
-    Dim porc_vale_pc As Decimal
 
     ''' <summary>
     ''' Defaults to False, while stockInicial next to it is an Integer defaulting to 0.
     ''' </summary>
-    Dim stockFinal As Boolean
 
     Dim TBPromocionesCruzadas As DataTable
-    Dim importe_promocion As Decimal
     Dim TBPromocionesCruzadasClientes As DataTable
-    Dim ID As Integer
 
     ''' <summary>
     ''' Unlike the Dim fields, which are Private, these auto-implemented properties can be set by
@@ -157,10 +148,7 @@ Partial Public Class VentaRapidaRetail
     ''' </summary>
     Public Property vale_prom_id As Integer
     Public Property IdModulo As Integer
-    Public Property vale_prom_porc As Decimal
     Public Property vale_prom_activo As Boolean
-    Public Property vale_prom_aplicado As Boolean
-    Public Property vale_prom_cupon As String
     Dim TBExcepcionDescuentos As DataTable
     ''' <summary>
     ''' Stays Nothing until a caller assigns it, so members must not be read while it is unset.

@@ -9,6 +9,7 @@ Imports DevExpress.XtraRichEdit.API.Native
 Imports DevExpress.XtraReports.UI
 
 Imports System.Configuration
+Imports Configuration = System.Configuration
 
 
 Imports System.Threading

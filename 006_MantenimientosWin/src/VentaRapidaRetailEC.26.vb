@@ -55,14 +55,8 @@ Partial Public Class VentaRapidaRetailEC
     End Sub
 
     ''Data de Vales Automaticos
-    Public Property TBValesAutomaticos As DataTable
 
     ''Data de Promociones
-    Public Property vale_prom_id As Integer
-    Public Property vale_prom_porc As Decimal
-    Public Property vale_prom_activo As Boolean
-    Public Property vale_prom_aplicado As Boolean
-    Public Property vale_prom_cupon As String
 
     Private Sub rgMoneda_EditValueChanged(sender As Object, e As EventArgs) Handles rgMoneda.EditValueChanged
         Actualizar_Labels()

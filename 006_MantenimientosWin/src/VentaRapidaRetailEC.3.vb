@@ -40,10 +40,7 @@ Partial Public Class VentaRapidaRetailEC
     Public Property TBValesXAplicarTemporada As DataTable
     Public Property vale_prom_id As Integer
     Public Property IdModulo As Integer
-    Public Property vale_prom_porc As Decimal
     Public Property vale_prom_activo As Boolean
-    Public Property vale_prom_aplicado As Boolean
-    Public Property vale_prom_cupon As String
     Public Property TBAnalizadoHD As DataTable
 
     Private Sub VentaRapidaRetail_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

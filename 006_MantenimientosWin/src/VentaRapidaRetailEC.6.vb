@@ -15,9 +15,6 @@ Imports DevExpress.XtraBars
 Partial Public Class VentaRapidaRetailEC
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property BEParametrosPuntos As ParametrosPuntos_BE
-    Public Property TBValesAutomaticos As DataTable
-    Public Property TBValesXAplicar As DataTable
 
     ''' <summary>
     ''' Resets shared survey and promotion caches in General, then loads branch, rates, grids and

@@ -24,11 +24,6 @@ Partial Public Class VentaRapidaRetailEdit
     Private _Cambiar_FPV As Boolean
     Private _Grabar_Cambio As Boolean
     Private _codigo_documento As String
-    Public Property TieneNroVoucher As Integer
-    Public Property TBValesAutomaticos As DataTable
-    Public Property Estado_Caja As Boolean
-    Public Property esNotaCredito As Boolean
-    Public Property TBTarjeta As DataTable
     Public Property Codigo_documento As String
         Get
             Return _codigo_documento

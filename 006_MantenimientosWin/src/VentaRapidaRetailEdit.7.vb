@@ -38,7 +38,7 @@ Partial Public Class VentaRapidaRetailEdit
             Else
                 ' ESC "!" selects a print mode. Raw printer commands are written only when not
                 ' using electronic invoicing.
-                fileName.WriteLine(ControlChars.Esc & "!" & Chr(17))
+                fileName.WriteLine(Chr(27) & "!" & Chr(17))
             End If
             fileName.WriteLine(Definiciones.Centrar_Impresion(System.Configuration.ConfigurationManager.AppSettings("nombre_tienda_pos"), long_linea))
             fileName.WriteLine(Definiciones.Centrar_Impresion("ANEXO : " & System.Configuration.ConfigurationManager.AppSettings("codigo_anexo"), long_linea))
@@ -46,7 +46,7 @@ Partial Public Class VentaRapidaRetailEdit
                 fileName.WriteLine(StrDup(long_linea, " "))
             Else
                 ' ESC "@" resets the printer. Electronic mode writes a blank line in its place.
-                fileName.WriteLine(ControlChars.Esc & "@")
+                fileName.WriteLine(Chr(27) & "@")
             End If
             fileName.WriteLine(Definiciones.Centrar_Impresion(System.Configuration.ConfigurationManager.AppSettings("razon_social_pos"), long_linea))
             fileName.WriteLine(Definiciones.Centrar_Impresion("RUC : " & System.Configuration.ConfigurationManager.AppSettings("ruc_pos"), long_linea))
@@ -251,8 +251,8 @@ Partial Public Class VentaRapidaRetailEdit
             Else
                 ' ESC "d" with 8 feeds 8 lines before the ESC "i" cut, so the footer clears the
                 ' cutter.
-                fileName.WriteLine(ControlChars.Esc & "d" & Chr(8))
-                fileName.WriteLine(ControlChars.Esc & "i")
+                fileName.WriteLine(Chr(27) & "d" & Chr(8))
+                fileName.WriteLine(Chr(27) & "i")
             End If
 
             If System.Configuration.ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") Then

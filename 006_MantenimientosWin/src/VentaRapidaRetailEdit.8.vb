@@ -16,6 +16,7 @@ Imports DevExpress.Utils.Drawing
 Imports DevExpress.XtraBars
 Imports Notificaciones
 Imports System.Configuration
+Imports Configuration = System.Configuration
 
 Partial Class VentaRapidaRetailEdit
     Inherits XtraForm

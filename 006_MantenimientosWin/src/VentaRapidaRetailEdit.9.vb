@@ -15,11 +15,9 @@ Partial Public Class VentaRapidaRetailEdit
 
     '*** DECLARACION DE BACKUPS DE DATOS PARA LA TABLA ***'
 
-    Property Codigo_documento As String
     ''' <summary>
     ''' Key shared by the updated document and its history copy.
     ''' </summary>
-    Property Codigo_Movimiento_Caja As Integer
 
     Sub Grabar_Documento_Venta()
         Try

@@ -161,11 +161,7 @@ Partial Public Class VentaRapidaRetailEdit
     ''' This is an Integer rather than a Boolean, so it reads as 0 until a caller sets it.
     ''' </summary>
     Public Property TieneNroVoucher As Integer
-    Public Property Codigo_Movimiento_Caja As Integer
 
-    Public Property Cambiar_FPV As Boolean
-    Public Property Grabar_Cambio As Boolean
-    Public Property codigo_documento As String
 
     ''' <summary>
     ''' These DataTable properties start as Nothing, unlike the private tables created with New, so

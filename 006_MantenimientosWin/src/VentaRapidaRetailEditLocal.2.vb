@@ -6,10 +6,6 @@ Imports System.Configuration
 Partial Public Class VentaRapidaRetailEditLocal
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property TieneNroVoucher As Integer
-    Public Property TBValesAutomaticos As DataTable
-    Public Property Estado_Caja As Boolean
-    Public Property TBTarjeta As DataTable
 
     Public Property Codigo_documento() As String
         Get

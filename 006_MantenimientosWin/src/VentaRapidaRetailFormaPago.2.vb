@@ -6,13 +6,6 @@ Imports System.Drawing.Drawing2D
 Partial Public Class VentaRapidaRetailFormaPago
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property guardar_cambio As Boolean
-    Public Property TBFormaPagoVenta As DataTable
-    Public Property TBTarjeta As DataTable
-    Public Property flag_pagaCon As String
-    Public Property idPersona As Integer
-    Public Property Estado_Caja As Boolean
-    Public Property esNotaCredito As Boolean
 
     Public Property PreImpreso As Boolean
         Get

@@ -8,34 +8,20 @@ Imports Utilitarios.Windows
 Partial Public Class VentaRapidaRetailFormaPago
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Public Property guardar_cambio As Boolean
-
-    Public Property TBTarjeta As DataTable
-
-    Public Property flag_pagaCon As String
-
-    Public Property Estado_Caja As Boolean
-
-    Public Property esNotaCredito As Boolean
-
-    Public Property PreImpreso As Boolean
-
-    Public Property Codigo_Auxiliar As Int32
-
-    Public Property Personal_Codigo As Int32
-
-    Public Property S_Total As Decimal
-
-    Public Property D_Total As Decimal
-
-    Public Property P_Efectivo As Decimal
-
-    Public Property SPago As Decimal
-
-    Public Property SCambio As Decimal
 
 
-    Public Property Tabla_FPV As DataTable
+
+
+
+
+
+
+
+
+
+
+
+
 
 #Region "BOTONES"
 

@@ -274,4 +274,5 @@ Partial Class bandejaAprobacionAC
 
     End Sub
 
+    Friend WithEvents RepositoryItem1 As New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
 End Class

@@ -44,7 +44,7 @@ Partial Class consignaciones
         Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
         Me.busAlmacen = New DevExpress.XtraEditors.LookUpEdit()
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
-        Me.cboClientes = New Mantenimientos.UC_Buscador_Nuevo()
+        Me.cboClientes = New UC_Buscador_Nuevo()
         Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
         Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
         Me.deFechaFin = New DevExpress.XtraEditors.DateEdit()

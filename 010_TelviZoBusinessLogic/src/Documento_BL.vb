@@ -58,7 +58,8 @@ Public Class Documento_BL
     End Function
 
     Public Shared Function Anular(ByVal Codigo_Documento As Object, ByVal IdAuditoria As Object) As Boolean
-        Return Datos.Ejecutar("UPDATE documento SET codigo_estado = '02' WHERE codigo_documento = @c", "@c", CStr(Codigo_Documento)) > 0
+        Dim a = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULADO")
+        Return Datos.Ejecutar("UPDATE documento SET codigo_estado = '02', idauditoria = @a WHERE codigo_documento = @c", "@c", CStr(Codigo_Documento), "@a", a) > 0
     End Function
 
     ''' <summary>Deletes the type and its reasons; "OK", or why not (it has series).</summary>

@@ -16,9 +16,13 @@ Public Class Encuesta_BL
             "FROM encuesta_respuesta r INNER JOIN encuesta_pregunta p ON p.idencuesta = r.idencuesta AND p.idpregunta = r.idpregunta " &
             "LEFT JOIN empresa e ON e.idempresa = r.idempresa LEFT JOIN m_sucursales s ON s.idsucursal = r.idsucursal LEFT JOIN persona pe ON pe.idpersona = r.idpersona " &
             "WHERE r.fecha >= @desde AND r.fecha < @hasta"
-        Dim ids = Array.ConvertAll(If(IdSucursales, "").Split({","c}, StringSplitOptions.RemoveEmptyEntries), Function(x) CInt(Val(x)))
-        If ids.Length > 0 Then sql &= " AND r.idsucursal IN (" & String.Join(", ", ids) & ")"
-        Return Datos.Tabla(sql & " ORDER BY r.fecha", "@desde", CDate(If(Desde, Date.MinValue)).Date, "@hasta", CDate(If(Hasta, Now)).Date.AddDays(1))
+        Dim p As New List(Of Object) From {"@desde", CDate(If(Desde, Date.MinValue)).Date, "@hasta", CDate(If(Hasta, Now)).Date.AddDays(1)}
+        Dim ids = If(IdSucursales, "").Split({","c}, StringSplitOptions.RemoveEmptyEntries)
+        For i = 0 To ids.Length - 1
+            p.Add("@s" & i) : p.Add(CInt(Val(ids(i))))
+        Next
+        If ids.Length > 0 Then sql &= " AND r.idsucursal IN (" & String.Join(", ", Enumerable.Range(0, ids.Length).Select(Function(i) "@s" & i)) & ")"
+        Return Datos.Tabla(sql & " ORDER BY r.fecha", p.ToArray())
     End Function
 
 End Class

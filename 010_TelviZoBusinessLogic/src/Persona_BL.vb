@@ -135,7 +135,8 @@ Public Class Persona_BL
 
     ''' <summary>Annuls the person (codigo_estado 02).</summary>
     Public Shared Function anular(ByVal IdPersona As Object) As Boolean
-        Return Datos.Ejecutar("UPDATE persona SET codigo_estado = '02' WHERE idpersona = @id", "@id", CInt(IdPersona)) > 0
+        Dim a = Datos.Auditar(CInt(If(Datos.Escalar("SELECT idauditoria FROM persona WHERE idpersona = @id", "@id", CInt(IdPersona)), 0)), "ANULADO")
+        Return Datos.Ejecutar("UPDATE persona SET codigo_estado = '02', idauditoria = @a WHERE idpersona = @id", "@id", CInt(IdPersona), "@a", a) > 0
     End Function
 
     ''' <summary>The id of the person found: TipoPersona (0 any) and, when given, Flag_Multiple (the one "various"

@@ -49,7 +49,8 @@ Public Class Sucursal_BL
     End Function
 
     Public Shared Function anula(ByVal IdSucursal As Object, ByVal IdAuditoria As Object) As Boolean
-        Return Datos.Ejecutar("UPDATE m_sucursales SET codigo_estado = '02' WHERE idsucursal = @id", "@id", CInt(IdSucursal)) > 0
+        Dim a = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULADO")
+        Return Datos.Ejecutar("UPDATE m_sucursales SET codigo_estado = '02', idauditoria = @a WHERE idsucursal = @id", "@id", CInt(IdSucursal), "@a", a) > 0
     End Function
 
     Public Shared Function eliminar(ByVal IdSucursal As Object) As Boolean

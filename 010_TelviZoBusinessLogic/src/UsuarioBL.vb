@@ -6,7 +6,7 @@ Public Class UsuarioBL
     ''' General.TB_Acceso (filled on first use from the grants of the user and of the user's groups) for that program
     ''' or for every program (codigo 0), with that access type or every one (tipo_acceso 0).</summary>
     Public Shared Function EsAccesible(ByVal Programa As General.ePrograma, ByVal TipoAcceso As Definiciones.eTipoAcceso) As Boolean
-        If General.TB_Acceso Is Nothing Then General.TB_Acceso = Accesos(Datos.Usuario())
+        If General.TB_Acceso Is Nothing Then General.TB_Acceso = Listar_Accesos(Datos.Usuario())
         Dim tb = General.TB_Acceso
         If tb.PrimaryKey.Length = 0 Then tb.PrimaryKey = {tb.Columns("codigo"), tb.Columns("tipo_acceso")}
         For Each codigo In {CInt(Programa), 0}
@@ -19,7 +19,7 @@ Public Class UsuarioBL
 
     ''' <summary>Program and access type pairs granted to the user directly or through the user's groups
     ''' (columns codigo, tipo_acceso); what the start keeps in General.TB_Acceso.</summary>
-    Public Shared Function Accesos(ByVal Codigo_Usuario As String) As DataTable
+    Public Shared Function Listar_Accesos(ByVal Codigo_Usuario As String) As DataTable
         Return Datos.Tabla("SELECT DISTINCT d.codigo, d.tipo_acceso FROM erp_acceso a " &
             "INNER JOIN erp_acceso_detalle d ON d.idacceso = a.idacceso " &
             "WHERE a.codigo_usuario = @u OR a.idgrupo IN (SELECT gu.idgrupo FROM erp_grupo_usuario gu " &
@@ -46,47 +46,53 @@ Public Class UsuarioBL
     End Function
 
     Public Shared Function Nuevo(ByVal BE As UsuarioBE, Optional ByVal TBProyectos As DataTable = Nothing) As Boolean
-        Using l As New Datos.Lote
-            l.Ejecutar("INSERT INTO usuario (codigo_usuario, clave, nombre, cargo, codigo_estado, email, flag_elige_proyecto, flag_elige_franquiciador) " &
-                       "VALUES (@Codigo_Usuario, @Clave, @Nombre, @Cargo, '01', @Email, @Flag_Elige_Proyecto, @Flag_Elige_Franquiciador)", Datos.DeBE(BE))
-            GrabarDetalles(l, BE, TBProyectos)
-            l.Confirmar()
-        End Using
-        Return True
+        Return Escribir(True, BE, BE.Grupos, BE.Empresas, TBProyectos)
     End Function
 
     Public Shared Function Grabar(ByVal BE As UsuarioBE, Optional ByVal TBProyectos As DataTable = Nothing) As Boolean
+        Return Escribir(False, BE, BE.Grupos, BE.Empresas, TBProyectos)
+    End Function
+
+    ''' <summary>Saves a user (UsuarioBE or Usuario_BE: the columns the entity lacks keep their value) and, when given,
+    ''' its groups, companies and projects (rows of TBProyectos with marca True).</summary>
+    Friend Shared Function Escribir(ByVal Nuevo As Boolean, ByVal BE As Object, ByVal Grupos As IEnumerable(Of Integer), ByVal Empresas As IEnumerable(Of Integer),
+                                    ByVal TBProyectos As DataTable) As Boolean
+        Dim p = Datos.DeBE(BE).Concat({"@Telefonos", Nothing, "@IdAuditoria", Nothing, "@Flag_Elige_Proyecto", Nothing, "@Flag_Elige_Franquiciador", Nothing}).ToArray()
+        Dim u As String = BE.Codigo_Usuario
         Using l As New Datos.Lote
-            If l.Ejecutar("UPDATE usuario SET clave = @Clave, nombre = @Nombre, cargo = @Cargo, email = @Email, " &
-                          "flag_elige_proyecto = @Flag_Elige_Proyecto, flag_elige_franquiciador = @Flag_Elige_Franquiciador WHERE codigo_usuario = @Codigo_Usuario", Datos.DeBE(BE)) = 0 Then Return False
-            GrabarDetalles(l, BE, TBProyectos)
+            If Nuevo Then
+                l.Ejecutar("INSERT INTO usuario (codigo_usuario, clave, nombre, cargo, codigo_estado, email, telefonos, flag_elige_proyecto, flag_elige_franquiciador, idauditoria) " &
+                           "VALUES (@Codigo_Usuario, @Clave, @Nombre, @Cargo, '01', @Email, @Telefonos, COALESCE(@Flag_Elige_Proyecto, 'N'), " &
+                           "COALESCE(@Flag_Elige_Franquiciador, 'N'), COALESCE(@IdAuditoria, 0))", p)
+            ElseIf l.Ejecutar("UPDATE usuario SET clave = @Clave, nombre = @Nombre, cargo = @Cargo, email = @Email, telefonos = COALESCE(@Telefonos, telefonos), " &
+                              "flag_elige_proyecto = COALESCE(@Flag_Elige_Proyecto, flag_elige_proyecto), flag_elige_franquiciador = COALESCE(@Flag_Elige_Franquiciador, " &
+                              "flag_elige_franquiciador), idauditoria = COALESCE(@IdAuditoria, idauditoria) WHERE codigo_usuario = @Codigo_Usuario", p) = 0 Then
+                Return False
+            End If
+            If Grupos IsNot Nothing Then
+                l.Ejecutar("DELETE FROM erp_grupo_usuario WHERE codigo_usuario = @u", "@u", u)
+                For Each g In Grupos
+                    l.Ejecutar("INSERT INTO erp_grupo_usuario (idgrupo, codigo_usuario) VALUES (@g, @u)", "@g", g, "@u", u)
+                Next
+            End If
+            If Empresas IsNot Nothing Then
+                l.Ejecutar("DELETE FROM usuario_empresa WHERE codigo_usuario = @u", "@u", u)
+                For Each e In Empresas
+                    l.Ejecutar("INSERT INTO usuario_empresa (codigo_usuario, idempresa) VALUES (@u, @e)", "@e", e, "@u", u)
+                Next
+            End If
+            If TBProyectos IsNot Nothing AndAlso TBProyectos.Columns.Contains("idsucursal") Then
+                l.Ejecutar("DELETE FROM usuario_proyecto WHERE codigo_usuario = @u", "@u", u)
+                For Each r As DataRow In TBProyectos.Rows
+                    If Not IsDBNull(r("marca")) AndAlso CBool(r("marca")) Then
+                        l.Ejecutar("INSERT INTO usuario_proyecto (codigo_usuario, idproyecto) VALUES (@u, @s)", "@s", r("idsucursal"), "@u", u)
+                    End If
+                Next
+            End If
             l.Confirmar()
         End Using
         Return True
     End Function
-
-    Private Shared Sub GrabarDetalles(ByVal l As Datos.Lote, ByVal BE As UsuarioBE, ByVal TBProyectos As DataTable)
-        If BE.Grupos IsNot Nothing Then
-            l.Ejecutar("DELETE FROM erp_grupo_usuario WHERE codigo_usuario = @u", "@u", BE.Codigo_Usuario)
-            For Each g In BE.Grupos
-                l.Ejecutar("INSERT INTO erp_grupo_usuario (idgrupo, codigo_usuario) VALUES (@g, @u)", "@g", g, "@u", BE.Codigo_Usuario)
-            Next
-        End If
-        If BE.Empresas IsNot Nothing Then
-            l.Ejecutar("DELETE FROM usuario_empresa WHERE codigo_usuario = @u", "@u", BE.Codigo_Usuario)
-            For Each e In BE.Empresas
-                l.Ejecutar("INSERT INTO usuario_empresa (codigo_usuario, idempresa) VALUES (@u, @e)", "@e", e, "@u", BE.Codigo_Usuario)
-            Next
-        End If
-        If TBProyectos IsNot Nothing AndAlso TBProyectos.Columns.Contains("idsucursal") Then
-            l.Ejecutar("DELETE FROM usuario_proyecto WHERE codigo_usuario = @u", "@u", BE.Codigo_Usuario)
-            For Each r As DataRow In TBProyectos.Rows
-                If Not IsDBNull(r("marca")) AndAlso CBool(r("marca")) Then
-                    l.Ejecutar("INSERT INTO usuario_proyecto (codigo_usuario, idproyecto) VALUES (@u, @s)", "@s", r("idsucursal"), "@u", BE.Codigo_Usuario)
-                End If
-            Next
-        End If
-    End Sub
 
     Public Shared Function Eliminar(ByVal Codigo_Usuario As String) As Boolean
         Using l As New Datos.Lote

@@ -67,12 +67,12 @@ namespace Microsoft.Practices.EnterpriseLibrary.Data
     public static class DatabaseFactory
     {
         /// <summary>The default database: the first connection string of the program's own
-        /// configuration file (those of machine.config are skipped).</summary>
+        /// configuration file (those that machine.config defines, LocalSqlServer and
+        /// Mono's LocalSqliteServer, are skipped).</summary>
         public static Database CreateDatabase()
         {
             foreach (ConnectionStringSettings settings in ConfigurationManager.ConnectionStrings)
-                if (settings.ElementInformation.Source != null && !settings.ElementInformation.Source.EndsWith("machine.config", StringComparison.OrdinalIgnoreCase)
-                    && !string.IsNullOrEmpty(settings.ConnectionString))
+                if (settings.Name != "LocalSqlServer" && settings.Name != "LocalSqliteServer" && !string.IsNullOrEmpty(settings.ConnectionString))
                     return new Sql.SqlDatabase(settings.ConnectionString);
             throw new ConfigurationErrorsException("No connection string is configured for the default database.");
         }

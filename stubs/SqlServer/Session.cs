@@ -284,6 +284,7 @@ sealed class Session
     sealed class ReturnSignal : Exception { }
 
     string lastSql; // the statement that failed, for the log
+    static readonly bool Trace = Environment.GetEnvironmentVariable("STANDIN_TRACE") == "1"; // log every statement
 
     void Error(TdsWriter w, Exception e)
     {
@@ -362,7 +363,7 @@ sealed class Session
         return Command(text, names, args);
     }
 
-    NpgsqlCommand Command(string text, List<string> names, Dictionary<string, object> args)
+    NpgsqlCommand Command(string text, List<string> names, Dictionary<string, object> args, bool typed = true)
     {
         var cmd = new NpgsqlCommand(text, pg, tx) { CommandTimeout = 0 };
         var shown = new StringBuilder(text);
@@ -370,22 +371,25 @@ sealed class Session
         {
             if (!vars.TryGetValue(n, out var v) && !args.TryGetValue(n, out v))
                 throw new SqlError(137, $"Must declare the scalar variable \"{n}\".");
-            cmd.Parameters.Add(Parameter(v));
+            cmd.Parameters.Add(Parameter(v, typed));
             shown.Append($"\n    ${cmd.Parameters.Count} {n} = {(v is byte[] b ? b.Length + " bytes" : v is DBNull ? "NULL" : v)}");
         }
         lastSql = shown.ToString();
+        if (Trace) Console.Error.WriteLine($"[{DateTime.Now:HH:mm:ss}] {catalog}: {lastSql}");
         return cmd;
     }
 
-    /// <summary>Values go as untyped text so that PostgreSQL takes the column's type, as SQL
-    /// Server converts implicitly; binary values go as bytea.</summary>
-    static NpgsqlParameter Parameter(object v)
+    /// <summary>Numbers and dates go typed; text, bit and NULL go untyped, so that PostgreSQL takes
+    /// the type of the column they meet, as SQL Server converts implicitly (procedure arguments go
+    /// untyped too, so that the function is found by name); binary values go as bytea.</summary>
+    static NpgsqlParameter Parameter(object v, bool typed)
     {
         var p = new NpgsqlParameter();
         switch (v)
         {
             case null or DBNull: p.NpgsqlDbType = NpgsqlDbType.Unknown; p.Value = DBNull.Value; break;
             case byte[] b: p.NpgsqlDbType = NpgsqlDbType.Bytea; p.Value = b; break;
+            case int or short or long or decimal or double or float or DateTime or Guid when typed: p.Value = v; break;
             case bool b: p.NpgsqlDbType = NpgsqlDbType.Unknown; p.Value = b ? "1" : "0"; break;
             case DateTime d: p.NpgsqlDbType = NpgsqlDbType.Unknown; p.Value = d.ToString("yyyy-MM-dd HH:mm:ss.FFFFFFF", CultureInfo.InvariantCulture); break;
             case IFormattable f: p.NpgsqlDbType = NpgsqlDbType.Unknown; p.Value = f.ToString(null, CultureInfo.InvariantCulture); break;
@@ -438,7 +442,7 @@ sealed class Session
             list.Add(string.IsNullOrEmpty(p.Name) ? value : p.Name.TrimStart('@').ToLowerInvariant() + " => " + value);
         }
         string fn = Translator.ToPostgres(Translator.Tokenize(proc), new List<string>());
-        using var cmd = Command($"SELECT * FROM {fn}({string.Join(", ", list)})", names, args);
+        using var cmd = Command($"SELECT * FROM {fn}({string.Join(", ", list)})", names, args, typed: false);
         if (!procRelations.TryGetValue((catalog, fn), out uint rel))
             procRelations[(catalog, fn)] = rel = CaseMap.ProcRelation(fn.Contains('.') ? fn : "\"" + catalog.ToLowerInvariant() + "\"." + fn);
         ReadResults(cmd, new CaseMap(Array.Empty<Tok>()) { Relation = rel }, w, rpc, 0xC1);

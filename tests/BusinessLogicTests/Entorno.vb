@@ -2,6 +2,9 @@ Imports System.Collections.Specialized
 Imports System.Configuration.Internal
 Imports System.Reflection
 
+' The tests share the settings and General's tables (one changes usuario_id for a moment): one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>What every test needs: this assembly's App.config in force (xunit's -noappdomain keeps the runner's), its
 ''' appSettings writable and kept as on .NET Framework (General.Conexion() sets idsucursal; Mono hands out a new read-only
 ''' copy on each read) and General.CredencialSistema taken from it, as the program's start does.</summary>

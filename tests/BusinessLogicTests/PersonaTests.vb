@@ -18,6 +18,10 @@ Public Class PersonaTests
         Assert.Equal("REGISTRO UNICO DE CONTRIBUYENTE", fila(0)("identidad"))
         Assert.Equal(id, Persona_BL.Obtener_IdPersona(0, "", "01", ruc))
         Assert.Empty(Persona_BL.Listar_Todos(2, ruc).Select("idpersona=" & id))
+        Assert.True(Persona_BL.anular(id))
+        Dim auditoria = Auditoria_BL.Listar_Todos_Movimientos(fila(0)("idauditoria"))
+        Assert.Equal({"CREACION", "ANULADO"}, auditoria.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("estado"))))
+        Assert.Equal("VENTAS", auditoria.Rows(0)("usuario"))
     End Sub
 
     <Fact>

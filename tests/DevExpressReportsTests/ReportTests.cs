@@ -9,6 +9,8 @@ namespace DevExpressReportsTests
 {
     public class ReportTests
     {
+        public ReportTests() { System.Threading.Thread.CurrentThread.CurrentCulture = System.Globalization.CultureInfo.InvariantCulture; }
+
         static DataTable Sales()
         {
             var t = new DataTable("Ventas");

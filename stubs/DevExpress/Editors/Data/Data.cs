@@ -25,7 +25,6 @@ namespace DevExpress.Data
         public CustomSummaryProcess SummaryProcess { get; }
         public object FieldValue { get; }
         public object TotalValue { get; set; }
-        public bool TotalValueReady { get; set; }
         public object GetValue(string fieldName) => getValue?.Invoke(fieldName);
     }
 

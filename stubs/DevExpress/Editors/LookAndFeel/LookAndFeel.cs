@@ -1,4 +1,4 @@
-// Stand-in for DevExpress.LookAndFeel and DevExpress.Skins: skin and style settings are kept and ignored.
+// Stand-in for DevExpress.LookAndFeel: skin and style settings are kept and ignored.
 using System;
 
 namespace DevExpress.LookAndFeel
@@ -12,21 +12,5 @@ namespace DevExpress.LookAndFeel
         public bool UseWindowsXPTheme { get; set; }
         public System.Drawing.Color SkinMaskColor { get; set; }
         public System.Drawing.Color SkinMaskColor2 { get; set; }
-        public void SetSkinStyle(string skinName) => SkinName = skinName;
-        public string ActiveSkinName => SkinName;
-    }
-
-    public class DefaultLookAndFeel : System.ComponentModel.Component
-    {
-        public UserLookAndFeel LookAndFeel => UserLookAndFeel.Default;
-    }
-}
-
-namespace DevExpress.Skins
-{
-    public static class SkinManager
-    {
-        public static void EnableFormSkins() { }
-        public static void EnableMdiFormSkins() { }
     }
 }

@@ -50,6 +50,7 @@ namespace DevExpress.Utils
         public Color BorderColor { get; set; }
         public Font Font { get => font; set { font = value; Options.UseFont = value != null; OnChanged(); } }
         public Image Image { get; set; }
+        public FontStyle FontStyleDelta { get; set; }
         public ContentAlignment ImageAlign { get; set; } = ContentAlignment.MiddleCenter;
 
         void OnChanged() => Changed?.Invoke(this, EventArgs.Empty);
@@ -60,7 +61,8 @@ namespace DevExpress.Utils
             if (c == null) return;
             if (Options.UseFont && font != null) c.Font = font;
             if (Options.UseForeColor && !foreColor.IsEmpty) c.ForeColor = foreColor;
-            if (Options.UseBackColor && !backColor.IsEmpty) c.BackColor = backColor;
+            if (Options.UseBackColor && !backColor.IsEmpty)
+                try { c.BackColor = backColor; } catch (ArgumentException) { } // a transparent colour the control cannot take
         }
     }
 

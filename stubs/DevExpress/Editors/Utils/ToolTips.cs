@@ -1,5 +1,5 @@
-// Stand-in for DevExpress.Utils super tooltips, images and shortcuts: kept as data; a control with a
-// SuperTip shows its text in a plain WinForms ToolTip.
+// Stand-in for DevExpress.Utils super tooltips, images and shortcuts: kept as data (a bar item shows its
+// SuperTip text as its tooltip).
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -34,25 +34,15 @@ namespace DevExpress.Utils
         public override string ToString() => string.Join(Environment.NewLine, Items.ConvertAll(i => i.Text));
     }
 
-    /// <summary>Shows tooltips of the controls given to SetToolTip/SetSuperTip.</summary>
-    public class ToolTipController : Component
-    {
-        readonly ToolTip tip = new ToolTip();
-        public void SetToolTip(Control c, string text) => tip.SetToolTip(c, text);
-        public void SetSuperTip(Control c, SuperToolTip t) => tip.SetToolTip(c, t?.ToString());
-        public static ToolTipController DefaultController { get; } = new ToolTipController();
-        protected override void Dispose(bool disposing) { if (disposing) tip.Dispose(); base.Dispose(disposing); }
-    }
-
     /// <summary>A list of images, indexed by position.</summary>
-    public class ImageCollection : Component
+    public class ImageCollection : Component, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         public ImageCollection() { }
         public ImageCollection(IContainer container) { container?.Add(this); }
         public List<Image> Images { get; } = new List<Image>();
-        public Size ImageSize { get; set; } = new Size(16, 16);
         public ImageCollectionStreamer ImageStream { get; set; }
-        public void AddImage(Image image) => Images.Add(image);
     }
 
     /// <summary>Designer-serialised images; the stand-in keeps none (missing images are blank).</summary>

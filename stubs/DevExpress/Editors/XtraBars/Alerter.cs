@@ -20,23 +20,14 @@ namespace DevExpress.XtraBars.Alerter
         public AppearanceObject AppearanceHotTrackedText { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         /// <summary>How long a window stays, in milliseconds.</summary>
-        public int AutoFormDelay { get; set; } = 7000;
-        public bool AllowHtmlText { get; set; }
-        public bool ShowPinButton { get; set; } = true;
-        public bool ShowCloseButton { get; set; } = true;
-
-        public event AlertClickEventHandler AlertClick;
-
-        public void Show(Form owner, string caption, string text) => Show(owner, caption, text, "", null);
+        const int AutoFormDelay = 7000;
         public void Show(Form owner, string caption, string text, Image image) => Show(owner, caption, text, "", image);
-        public void Show(Form owner, string caption, string text, string hotTrackedText) => Show(owner, caption, text, hotTrackedText, null);
 
-        public void Show(Form owner, string caption, string text, string hotTrackedText, Image image)
+        public void Show(Form owner, string caption, string text, string hotTrackedText = "", Image image = null)
         {
-            var info = new AlertInfo(caption, text, hotTrackedText, image);
             try
             {
-                var f = new AlertForm(this, info);
+                var f = new AlertForm(this, caption, text, image);
                 f.Show();
             }
             catch (Exception ex) when (ex is InvalidOperationException || ex is TypeInitializationException || ex is ArgumentException)
@@ -46,31 +37,27 @@ namespace DevExpress.XtraBars.Alerter
             }
         }
 
-        public void Show(Form owner, AlertInfo info) => Show(owner, info.Caption, info.Text, info.HotTrackedText, info.Image);
-
-        internal void RaiseAlertClick(AlertInfo info) => AlertClick?.Invoke(this, new AlertClickEventArgs(info));
-
         sealed class AlertForm : Form
         {
             readonly Timer timer = new Timer();
 
-            public AlertForm(AlertControl owner, AlertInfo info)
+            public AlertForm(AlertControl owner, string caption, string text, Image image)
             {
                 FormBorderStyle = FormBorderStyle.FixedToolWindow;
                 ShowInTaskbar = false;
                 TopMost = true;
                 StartPosition = FormStartPosition.Manual;
-                Text = info.Caption ?? "";
+                Text = caption ?? "";
                 Size = new Size(320, 120);
                 var area = Screen.PrimaryScreen.WorkingArea;
                 Location = new Point(area.Right - Width - 8, area.Bottom - Height - 8);
-                var pic = new PictureBox { Image = info.Image, Dock = DockStyle.Left, Width = info.Image != null ? 56 : 0, SizeMode = PictureBoxSizeMode.CenterImage };
-                var label = new Label { Text = info.Text ?? "", Dock = DockStyle.Fill, Padding = new Padding(6), TextAlign = ContentAlignment.MiddleLeft };
+                var pic = new PictureBox { Image = image, Dock = DockStyle.Left, Width = image != null ? 56 : 0, SizeMode = PictureBoxSizeMode.CenterImage };
+                var label = new Label { Text = text ?? "", Dock = DockStyle.Fill, Padding = new Padding(6), TextAlign = ContentAlignment.MiddleLeft };
                 owner.AppearanceText.ApplyTo(label);
                 Controls.Add(label);
                 Controls.Add(pic);
-                label.Click += (s, e) => { owner.RaiseAlertClick(info); Close(); };
-                timer.Interval = Math.Max(1000, owner.AutoFormDelay);
+                label.Click += (s, e) => Close();
+                timer.Interval = AutoFormDelay;
                 timer.Tick += (s, e) => Close();
                 timer.Start();
             }
@@ -79,23 +66,4 @@ namespace DevExpress.XtraBars.Alerter
             protected override void Dispose(bool disposing) { if (disposing) timer.Dispose(); base.Dispose(disposing); }
         }
     }
-
-    public class AlertInfo
-    {
-        public AlertInfo(string caption, string text) : this(caption, text, "", null) { }
-        public AlertInfo(string caption, string text, string hotTrackedText, Image image) { Caption = caption; Text = text; HotTrackedText = hotTrackedText; Image = image; }
-        public string Caption { get; set; }
-        public string Text { get; set; }
-        public string HotTrackedText { get; set; }
-        public Image Image { get; set; }
-        public object Tag { get; set; }
-    }
-
-    public class AlertClickEventArgs : EventArgs
-    {
-        public AlertClickEventArgs(AlertInfo info) { Info = info; }
-        public AlertInfo Info { get; }
-    }
-
-    public delegate void AlertClickEventHandler(object sender, AlertClickEventArgs e);
 }

@@ -19,9 +19,7 @@ namespace DevExpress.XtraBars
     {
         public BarShortcut() : this(Keys.None) { }
         public BarShortcut(Keys key) { Key = key; }
-        public BarShortcut(Keys key1, Keys key2) { Key = key1; SecondKey = key2; }
         public Keys Key { get; }
-        public Keys SecondKey { get; }
         public bool IsExist => Key != Keys.None;
         public static readonly BarShortcut Empty = new BarShortcut();
         public override string ToString() => Key == Keys.None ? "" : new KeysConverter().ConvertToString(Key);
@@ -39,7 +37,6 @@ namespace DevExpress.XtraBars
     public class BarItemAppearance
     {
         public AppearanceObject Normal { get; } = new AppearanceObject();
-        public AppearanceObject Hovered { get; } = new AppearanceObject();
         public AppearanceObject Pressed { get; } = new AppearanceObject();
         public AppearanceObject Disabled { get; } = new AppearanceObject();
     }
@@ -71,6 +68,12 @@ namespace DevExpress.XtraBars
             Add(l);
             return l;
         }
+        public BarItemLink Add(BarItem item, bool beginGroup, string keyTip, string dropDownKeyTip, bool visible)
+        {
+            var l = Add(item, beginGroup);
+            l.Visible = visible;
+            return l;
+        }
         public void AddRange(BarItem[] items) { foreach (var i in items) Add(i); }
         public void Remove(BarItem item) { foreach (var l in this.Where(l => l.Item == item).ToList()) Remove(l); }
         protected override void InsertItem(int index, BarItemLink item) { base.InsertItem(index, item); Changed?.Invoke(this, EventArgs.Empty); }
@@ -84,6 +87,8 @@ namespace DevExpress.XtraBars
         public LinkPersistInfo() { }
         public LinkPersistInfo(BarItem item) : this(item, false) { }
         public LinkPersistInfo(BarItem item, bool beginGroup) { Item = item; BeginGroup = beginGroup; }
+        public LinkPersistInfo(BarLinkUserDefines userDefine, bool beginGroup, BarItem item, bool visible)
+        { UserDefine = userDefine; BeginGroup = beginGroup; Item = item; Visible = visible; }
         public LinkPersistInfo(BarLinkUserDefines userDefine, BarItem item, BarItemPaintStyle paintStyle)
         { UserDefine = userDefine; Item = item; PaintStyle = paintStyle; }
         public LinkPersistInfo(BarLinkUserDefines userDefine, BarItem item, string keyTip, bool beginGroup, bool visible, bool mostRecentlyUsed,
@@ -143,7 +148,6 @@ namespace DevExpress.XtraBars
         public Image GlyphDisabled { get; set; }
         public Image LargeGlyphDisabled { get; set; }
         public int ImageIndex { get; set; } = -1;
-        public int LargeImageIndex { get; set; } = -1;
         public BarShortcut ItemShortcut { get; set; } = BarShortcut.Empty;
         public BarItemLinkAlignment Alignment { get; set; }
         public BarItemCaptionAlignment CaptionAlignment { get; set; }
@@ -153,16 +157,12 @@ namespace DevExpress.XtraBars
         public AppearanceObject AppearanceDisabled => ItemAppearance.Disabled;
         public BarItemEventFireMode ItemClickFireMode { get; set; }
         public BarMenuMerge MergeType { get; set; }
-        public int MergeOrder { get; set; }
         public BarItemPaintStyle PaintStyle { get; set; }
         public DevExpress.XtraEditors.Controls.BorderStyles Border { get; set; }
         public SuperToolTip SuperTip { get; set; }
         public string Hint { get; set; } = "";
         public int LargeWidth { get; set; }
-        public int SmallWithTextWidth { get; set; }
-        public int SmallWithoutTextWidth { get; set; }
         public BarManagerCategory Category { get; set; }
-        public Guid CategoryGuid { get; set; }
         public string Description { get; set; }
         public DevExpress.XtraBars.Ribbon.RibbonItemStyles RibbonStyle { get; set; }
         public BarManager Manager { get; internal set; }
@@ -170,7 +170,7 @@ namespace DevExpress.XtraBars
         /// <summary>The links of this item in bars and menus.</summary>
         public IList<BarItemLink> Links => links;
 
-        public event ItemClickEventHandler ItemClick, ItemPress, ItemDoubleClick;
+        public event ItemClickEventHandler ItemClick;
 
         /// <summary>Shown in the running program (Always or OnlyInRuntime).</summary>
         public bool IsVisible => visibility == BarItemVisibility.Always || visibility == BarItemVisibility.OnlyInRuntime;
@@ -181,7 +181,6 @@ namespace DevExpress.XtraBars
         {
             if (!enabled) return;
             var e = new ItemClickEventArgs(this, link);
-            ItemPress?.Invoke(this, e);
             OnClick(e);
             ItemClick?.Invoke(this, e);
             Manager?.RaiseItemClick(e);
@@ -244,12 +243,9 @@ namespace DevExpress.XtraBars
         bool down;
         public BarButtonStyle ButtonStyle { get; set; }
         public int GroupIndex { get; set; }
-        public bool AllowAllUp { get; set; }
         public bool ActAsDropDown { get; set; }
         public object DropDownControl { get; set; }
-        public bool DropDownEnabled { get; set; } = true;
-        public bool Down { get => down; set { if (down == value) return; down = value; Refresh(); DownChanged?.Invoke(this, new ItemClickEventArgs(this, null)); } }
-        public event ItemClickEventHandler DownChanged;
+        public bool Down { get => down; set { if (down == value) return; down = value; Refresh(); } }
 
         protected override void OnClick(ItemClickEventArgs e)
         {
@@ -273,7 +269,6 @@ namespace DevExpress.XtraBars
     {
         public BarLargeButtonItem() { }
         public BarLargeButtonItem(BarManager manager, string caption) : base(manager, caption) { }
-        public int MinSize { get; set; }
         protected override Image ViewImage(ToolStripItem v) => v is ToolStripMenuItem ? (Glyph ?? LargeGlyph) : (LargeGlyph ?? Glyph);
     }
 
@@ -288,12 +283,11 @@ namespace DevExpress.XtraBars
             set { if (isChecked == value) return; isChecked = value; Refresh(); CheckedChanged?.Invoke(this, new ItemClickEventArgs(this, Links.FirstOrDefault())); }
         }
         public bool BindableChecked { get => Checked; set => Checked = value; }
-        public CheckBoxVisibility CheckBoxVisibility { get; set; }
         public event ItemClickEventHandler CheckedChanged;
 
         protected override void OnClick(ItemClickEventArgs e)
         {
-            if (GroupIndex > 0 && Checked && !AllowAllUp) return;
+            if (GroupIndex > 0 && Checked) return;
             Checked = !Checked;
             if (Checked && GroupIndex > 0 && Manager != null)
                 foreach (var o in Manager.Items.OfType<BarCheckItem>()) if (o != this && o.GroupIndex == GroupIndex) o.Checked = false;
@@ -307,14 +301,11 @@ namespace DevExpress.XtraBars
         }
     }
 
-    public enum CheckBoxVisibility { None, BeforeText, AfterText }
-
     public class BarStaticItem : BarItem
     {
         public StringAlignment TextAlignment { get; set; } = StringAlignment.Near;
         public BarStaticItemSize AutoSize { get; set; }
         public int Width { get; set; }
-        public bool ShowImageInToolbar { get; set; } = true;
 
         protected override ToolStripItem CreateToolStripItem(BarItemLink link, bool inMenu)
         {
@@ -326,7 +317,7 @@ namespace DevExpress.XtraBars
         protected override void Update(ToolStripItem v, BarItemLink link)
         {
             base.Update(v, link);
-            v.DisplayStyle = v.Image != null && ShowImageInToolbar ? ToolStripItemDisplayStyle.ImageAndText : ToolStripItemDisplayStyle.Text;
+            v.DisplayStyle = v.Image != null ? ToolStripItemDisplayStyle.ImageAndText : ToolStripItemDisplayStyle.Text;
             v.TextImageRelation = TextImageRelation.ImageBeforeText;
             v.TextAlign = TextAlignment == StringAlignment.Center ? ContentAlignment.MiddleCenter : TextAlignment == StringAlignment.Far ? ContentAlignment.MiddleRight : ContentAlignment.MiddleLeft;
             if (Width > 0 || link.Width > 0) { v.AutoSize = false; v.Width = link.Width > 0 ? link.Width : Width; }
@@ -344,11 +335,9 @@ namespace DevExpress.XtraBars
 
         public RepositoryItem Edit { get => edit; set { edit = value; } }
         public int Width { get; set; } = 100;
-        public int EditHeight { get; set; }
         public EditorShowMode EditorShowMode { get; set; }
         public bool VisibleWhenVertical { get; set; }
-        public bool CanOpenEdit { get; set; } = true;
-        public event EventHandler EditValueChanged, ShownEditor, HiddenEditor;
+        public event EventHandler EditValueChanged;
 
         public object EditValue
         {
@@ -386,10 +375,7 @@ namespace DevExpress.XtraBars
         public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
         public bool ShowMenuCaption { get; set; }
         public string MenuCaption { get; set; }
-        public event EventHandler Popup, CloseUp;
-
-        public void AddItem(BarItem item) => ItemLinks.Add(item);
-        public void AddItems(BarItem[] items) => ItemLinks.AddRange(items);
+        public event EventHandler Popup;
 
         internal IEnumerable<BarItemLink> AllLinks() =>
             LinksPersistInfo.Where(p => p.Item != null).Select(p => new BarItemLink(p.Item, p.BeginGroup) { Visible = p.Visible, Width = p.Width })
@@ -408,7 +394,6 @@ namespace DevExpress.XtraBars
                 }
                 Popup?.Invoke(this, EventArgs.Empty);
             };
-            d.DropDownClosed += (s, e) => CloseUp?.Invoke(this, EventArgs.Empty);
             d.DropDownItems.Add(new ToolStripMenuItem(" "));
             return d;
         }
@@ -446,15 +431,12 @@ namespace DevExpress.XtraBars
         public bool MultiLine { get; set; }
         public bool RotateWhenVertical { get; set; } = true;
         public bool UseWholeRow { get; set; }
-        public bool DrawSizeGrip { get; set; }
         public bool Hidden { get; set; }
     }
 
     public class BarAppearances
     {
         public AppearanceObject Normal { get; } = new AppearanceObject();
-        public AppearanceObject Hovered { get; } = new AppearanceObject();
-        public AppearanceObject Pressed { get; } = new AppearanceObject();
         public AppearanceObject Disabled { get; } = new AppearanceObject();
     }
 
@@ -474,7 +456,6 @@ namespace DevExpress.XtraBars
         public BarDockStyle DockStyle { get; set; }
         public BarCanDockStyle CanDockStyle { get; set; }
         public Point FloatLocation { get; set; }
-        public Size FloatSize { get; set; }
         public BarOptions OptionsBar { get; } = new BarOptions();
         public AppearanceObject Appearance => BarAppearance.Normal;
         public BarAppearances BarAppearance { get; } = new BarAppearances();
@@ -484,10 +465,6 @@ namespace DevExpress.XtraBars
         public object StandaloneBarDockControl { get; set; }
         public bool Visible { get => visible; set { visible = value; if (View != null) View.Visible = value; } }
 
-        public void AddItem(BarItem item) => ItemLinks.Add(item);
-        public void AddItems(BarItem[] items) => ItemLinks.AddRange(items);
-        public void BeginUpdate() { }
-        public void EndUpdate() { }
 
         /// <summary>The links to show: the designer's LinksPersistInfo, then links added in code.</summary>
         internal IEnumerable<BarItemLink> AllLinks() =>
@@ -568,13 +545,9 @@ namespace DevExpress.XtraBars
         public DevExpress.XtraBars.Docking.DockManager DockManager { get; set; }
         public bool ShowFullMenusAfterDelay { get; set; }
         public bool AllowShowToolbarsPopup { get; set; } = true;
-        public bool AllowCustomization { get; set; } = true;
         public bool AllowQuickCustomization { get; set; } = true;
-        public bool CloseButtonAffectAllTabs { get; set; }
         public bool ShowCloseButton { get; set; }
         public object Images { get; set; }
-        public object LargeImages { get; set; }
-        public object ToolTipController { get; set; }
         public UserLookAndFeel LookAndFeel => Controller?.LookAndFeel ?? UserLookAndFeel.Default;
 
         public event ItemClickEventHandler ItemClick;
@@ -610,7 +583,7 @@ namespace DevExpress.XtraBars
         }
 
         /// <summary>Sees each key pressed in the program before the focused control and hands it to the bar
-        /// managers of the active form (its active MDI child first).</summary>
+        /// managers of the form holding the focus (its active MDI child first, its MDI parent last).</summary>
         sealed class ShortcutFilter : IMessageFilter
         {
             static ShortcutFilter instance;
@@ -628,13 +601,13 @@ namespace DevExpress.XtraBars
             {
                 const int WM_KEYDOWN = 0x100, WM_SYSKEYDOWN = 0x104;
                 if (m.Msg != WM_KEYDOWN && m.Msg != WM_SYSKEYDOWN) return false;
-                var active = System.Windows.Forms.Form.ActiveForm;
-                if (active == null) return false;
+                var target = Control.FromChildHandle(m.HWnd)?.FindForm() ?? System.Windows.Forms.Form.ActiveForm;
+                if (target == null) return false;
                 Keys key = (Keys)(int)(long)m.WParam | Control.ModifierKeys;
                 var live = new List<BarManager>();
                 managers.RemoveAll(w => !w.TryGetTarget(out var x));
                 foreach (var w in managers) if (w.TryGetTarget(out var x) && x.form != null && !x.form.IsDisposed) live.Add(x);
-                foreach (var f in new[] { active.ActiveMdiChild, active })
+                foreach (var f in new[] { target.ActiveMdiChild, target, target.MdiParent })
                 {
                     if (f == null) continue;
                     foreach (var bm in live)
@@ -671,8 +644,6 @@ namespace DevExpress.XtraBars
         public void BeginUpdate() { }
         public void EndUpdate() { }
         public void ForceInitialize() { }
-        public void ForceLinkCreate() { }
-        public int GetNewItemId() => ++MaxItemId;
     }
 
     /// <summary>A context menu of bar items.</summary>
@@ -688,18 +659,10 @@ namespace DevExpress.XtraBars
         public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
         public bool ShowCaption { get; set; }
         public string MenuCaption { get; set; }
-        public event CancelEventHandler BeforePopup;
-        public event EventHandler Popup, CloseUp;
-
-        public void AddItem(BarItem item) => ItemLinks.Add(item);
-        public void AddItems(BarItem[] items) => ItemLinks.AddRange(items);
-        public void ClearLinks() => ItemLinks.Clear();
+        public event EventHandler Popup;
 
         public void ShowPopup(Point screenPoint)
         {
-            var c = new CancelEventArgs();
-            BeforePopup?.Invoke(this, c);
-            if (c.Cancel) return;
             menu?.Dispose();
             menu = new ContextMenuStrip();
             var links = LinksPersistInfo.Where(p => p.Item != null).Select(p => new BarItemLink(p.Item, p.BeginGroup)).Concat(ItemLinks);
@@ -708,13 +671,11 @@ namespace DevExpress.XtraBars
                 if (l.BeginGroup && menu.Items.Count > 0) menu.Items.Add(new ToolStripSeparator());
                 menu.Items.Add(l.Item.CreateView(l, true));
             }
-            menu.Closed += (s, e) => CloseUp?.Invoke(this, EventArgs.Empty);
             Popup?.Invoke(this, EventArgs.Empty);
             menu.Show(screenPoint);
         }
 
         public void ShowPopup(BarManager manager, Point screenPoint) => ShowPopup(screenPoint);
-        public void HidePopup() => menu?.Close();
         public bool Visible => menu != null && menu.Visible;
         void ISupportInitialize.BeginInit() { }
         void ISupportInitialize.EndInit() { }

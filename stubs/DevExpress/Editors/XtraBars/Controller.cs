@@ -28,7 +28,6 @@ namespace DevExpress.XtraBars
         public AppearanceObject MainMenu { get; } = new AppearanceObject();
         public AppearanceObject StatusBar { get; } = new AppearanceObject();
         public SubMenuAppearances SubMenu { get; } = new SubMenuAppearances();
-        public AppearanceObject ItemsFont { get; } = new AppearanceObject();
     }
 
     public class SubMenuAppearances

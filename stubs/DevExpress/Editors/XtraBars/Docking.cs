@@ -78,9 +78,6 @@ namespace DevExpress.XtraBars.Docking
             set { visibility = value; Visible = value != DockVisibility.Hidden; }
         }
 
-        public void Close() => Visibility = DockVisibility.Hidden;
-        public void Show() => Visibility = DockVisibility.Visible;
-        public event EventHandler ClosingPanel, ClosedPanel;
 
         protected override void OnControlAdded(ControlEventArgs e) { base.OnControlAdded(e); caption.SendToBack(); }
     }
@@ -124,7 +121,6 @@ namespace DevExpress.XtraBars.Docking
         public DockManager(IContainer container) { container?.Add(this); }
 
         public DockPanelCollection RootPanels { get; } = new DockPanelCollection();
-        public DockPanelCollection Panels => RootPanels;
         public AutoHideContainerCollection AutoHideContainers { get; } = new AutoHideContainerCollection();
         public System.Collections.Specialized.StringCollection TopZIndexControls { get; } = new System.Collections.Specialized.StringCollection();
         public BarAndDockingController Controller { get; set; }
@@ -159,15 +155,6 @@ namespace DevExpress.XtraBars.Docking
                 if (TopZIndexControls.Contains(c.GetType().FullName) || c is DevExpress.XtraBars.BarDockControl) outer.Add(c);
             outer.Sort((a, b) => form.Controls.GetChildIndex(a).CompareTo(form.Controls.GetChildIndex(b)));
             foreach (var c in outer) c.SendToBack();
-        }
-
-        /// <summary>A new panel docked on the form.</summary>
-        public DockPanel AddPanel(DockingStyle dock)
-        {
-            var p = new DockPanel { Dock = dock, DockManager = this };
-            RootPanels.Add(p);
-            form?.Controls.Add(p);
-            return p;
         }
 
         void ISupportInitialize.BeginInit() { }

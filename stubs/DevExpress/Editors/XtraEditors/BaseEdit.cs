@@ -22,7 +22,6 @@ namespace DevExpress.XtraEditors
         public string ToolTip { get; set; }
         public string ToolTipTitle { get; set; }
         public SuperToolTip SuperTip { get; set; }
-        public ToolTipController ToolTipController { get; set; }
         public object StyleController { get; set; }
     }
 
@@ -116,19 +115,15 @@ namespace DevExpress.XtraEditors
         }
 
         public object OldEditValue => oldEditValue;
-        public bool IsModified { get; set; }
         public bool EnterMoveNextControl { get; set; }
         public object MenuManager { get; set; }
-        public bool InplaceType { get; set; }
         public bool AutoSizeInLayoutControl { get; set; }
         public virtual bool ReadOnly { get => properties.ReadOnly; set => properties.ReadOnly = value; }
         public string ErrorText { get; set; }
-        public bool IsEditorActive => ContainsFocus;
         public bool IsInitializing => false;
 
         public event EventHandler EditValueChanged;
         public event ChangingEventHandler EditValueChanging;
-        public event CustomDisplayTextEventHandler CustomDisplayText;
 
         /// <summary>Sets EditValue, raising EditValueChanging (which may cancel) then EditValueChanged.</summary>
         protected bool ChangeEditValue(object value)
@@ -140,7 +135,6 @@ namespace DevExpress.XtraEditors
             oldEditValue = editValue;
             editValue = ch.NewValue;
             if (!Syncing) UpdateDisplay();
-            IsModified = true;
             OnEditValueChanged(EventArgs.Empty);
             return true;
         }
@@ -185,9 +179,7 @@ namespace DevExpress.XtraEditors
         /// <summary>The text shown for the current value.</summary>
         public virtual string GetDisplayText()
         {
-            string text = properties.GetDisplayText(editValue);
-            if (CustomDisplayText != null) { var e = new CustomDisplayTextEventArgs(editValue, text); CustomDisplayText(this, e); text = e.DisplayText; }
-            return text;
+            return properties.GetDisplayText(editValue);
         }
 
         /// <summary>The value a text stands for (Text setter).</summary>
@@ -202,9 +194,6 @@ namespace DevExpress.XtraEditors
         public string DisplayText => GetDisplayText();
 
         public virtual void Reset() => EditValue = null;
-        public bool DoValidate() => true;
-        public void SendKey(Keys key) { }
-        public new bool Validate() => true;
         public void RefreshEditValue() => UpdateDisplay();
         public void SelectAll() { if (Inner is TextBoxBase t) t.SelectAll(); }
 
@@ -290,23 +279,11 @@ namespace DevExpress.XtraEditors
             Box.MaxLength = p.MaxLength > 0 ? p.MaxLength : 32767;
             Box.CharacterCasing = p.CharacterCasing;
             if (p.PasswordChar != '\0') Box.PasswordChar = p.PasswordChar;
-            Box.UseSystemPasswordChar = p.UseSystemPasswordChar;
             var h = p.Appearance.TextOptions.ToHorizontalAlignment();
             Box.TextAlign = h;
         }
 
         public override bool ReadOnly { get => base.ReadOnly; set { base.ReadOnly = value; if (Box != null) Box.ReadOnly = value; } }
-        public int SelectionStart { get => Box?.SelectionStart ?? 0; set { if (Box != null) Box.SelectionStart = value; } }
-        public int SelectionLength { get => Box?.SelectionLength ?? 0; set { if (Box != null) Box.SelectionLength = value; } }
-        public string SelectedText { get => Box?.SelectedText ?? ""; set { if (Box != null) Box.SelectedText = value; } }
-        public void DeselectAll() => Box?.DeselectAll();
-        public void Select(int start, int length) => Box?.Select(start, length);
-        public void ScrollToCaret() => Box?.ScrollToCaret();
-        public void Copy() => Box?.Copy();
-        public void Paste() => Box?.Paste();
-        public void Cut() => Box?.Cut();
-        public void Undo() => Box?.Undo();
-        public int MaxLength { get => Properties.MaxLength; set => Properties.MaxLength = value; }
     }
 
     public class MemoEdit : TextEdit
@@ -324,8 +301,7 @@ namespace DevExpress.XtraEditors
         {
             base.ApplyProperties();
             if (Box == null) return;
-            Box.ScrollBars = Properties.ScrollBars; Box.WordWrap = Properties.WordWrap; Box.AcceptsTab = Properties.AcceptsTab;
+            Box.ScrollBars = Properties.ScrollBars; Box.WordWrap = Properties.WordWrap;
         }
-        public string[] Lines { get => Box.Lines; set => Box.Lines = value; }
     }
 }

@@ -36,7 +36,7 @@ namespace DevExpress.XtraEditors
         protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemButtonEdit();
         public new RepositoryItemButtonEdit Properties => (RepositoryItemButtonEdit)base.Properties;
 
-        public event ButtonPressedEventHandler ButtonClick, ButtonPressed;
+        public event ButtonPressedEventHandler ButtonClick;
 
         /// <summary>Buttons the inner control already stands for (a drop-down list's arrow) get no plain button.</summary>
         protected virtual bool ShowsButton(EditorButton b) => true;
@@ -59,7 +59,6 @@ namespace DevExpress.XtraEditors
         {
             if (button == null) return;
             var e = new ButtonPressedEventArgs(button);
-            ButtonPressed?.Invoke(this, e);
             ButtonClick?.Invoke(this, e);
             Properties.RaiseButtonClick(this, e);
             OnButtonClick(button);
@@ -78,19 +77,6 @@ namespace DevExpress.XtraEditors
         }
     }
 
-    public class HyperLinkEdit : ButtonEdit
-    {
-        public HyperLinkEdit() { if (Box != null) { Box.ForeColor = Color.Blue; Box.Font = new Font(Box.Font, FontStyle.Underline); Box.DoubleClick += (s, e) => ShowBrowser(); } }
-        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemHyperLinkEdit();
-        public new RepositoryItemHyperLinkEdit Properties => (RepositoryItemHyperLinkEdit)base.Properties;
-        public event EventHandler OpenLink;
-        public void ShowBrowser()
-        {
-            OpenLink?.Invoke(this, EventArgs.Empty);
-            Properties.RaiseOpenLink(this);
-        }
-    }
-
     public abstract class PopupBaseEdit : ButtonEdit
     {
         public new RepositoryItemPopupBase Properties => (RepositoryItemPopupBase)base.Properties;
@@ -98,9 +84,8 @@ namespace DevExpress.XtraEditors
             !(b.Kind == ButtonPredefines.Combo || b.Kind == ButtonPredefines.DropDown || b.Kind == ButtonPredefines.Down && IsListInner);
         bool IsListInner => Inner is ComboBox || Inner is DateTimePicker;
 
-        public event CancelEventHandler QueryPopUp, QueryCloseUp;
-        public event EventHandler Popup, Closed;
-        public event CloseUpEventHandler CloseUp;
+        public event CancelEventHandler QueryPopUp;
+        public event EventHandler Popup;
 
         public bool IsPopupOpen { get; protected set; }
 
@@ -115,23 +100,7 @@ namespace DevExpress.XtraEditors
 
         protected void RaisePopup() { IsPopupOpen = true; Popup?.Invoke(this, EventArgs.Empty); Properties.RaisePopup(this); }
 
-        protected bool RaiseQueryCloseUp()
-        {
-            var e = new CancelEventArgs();
-            QueryCloseUp?.Invoke(this, e);
-            Properties.RaiseQueryCloseUp(this, e);
-            return !e.Cancel;
-        }
-
-        protected void RaiseClosed(object value, bool accept)
-        {
-            IsPopupOpen = false;
-            var e = new CloseUpEventArgs(value, accept);
-            CloseUp?.Invoke(this, e);
-            Properties.RaiseCloseUp(this, e);
-            Closed?.Invoke(this, EventArgs.Empty);
-            Properties.RaiseClosed(this);
-        }
+        protected void RaiseClosed() => IsPopupOpen = false;
 
         public virtual void ShowPopup()
         {
@@ -143,13 +112,11 @@ namespace DevExpress.XtraEditors
             if (Inner is ComboBox c) c.DroppedDown = false;
         }
 
-        public void CancelPopup() => ClosePopup();
-
         /// <summary>Wires a ComboBox inner control's drop-down to the popup events.</summary>
         protected void WireCombo(ComboBox c)
         {
             c.DropDown += (s, e) => { BeforeDropDown(); RaisePopup(); };
-            c.DropDownClosed += (s, e) => RaiseClosed(EditValue, true);
+            c.DropDownClosed += (s, e) => RaiseClosed();
         }
 
         protected virtual void BeforeDropDown() { }
@@ -222,13 +189,6 @@ namespace DevExpress.XtraEditors
             set => EditValue = value >= 0 && value < Properties.Items.Count ? Properties.Items[value] : null;
         }
 
-        public object SelectedItem { get => SelectedIndex >= 0 ? Properties.Items[SelectedIndex] : null; set => EditValue = value; }
-    }
-
-    public class ImageComboBoxEdit : ComboBoxEdit
-    {
-        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemImageComboBox();
-        public new RepositoryItemImageComboBox Properties => (RepositoryItemImageComboBox)base.Properties;
     }
 
     public class LookUpEditBase : PopupBaseEdit
@@ -334,7 +294,7 @@ namespace DevExpress.XtraEditors
         {
             var p = new DateTimePicker { Format = DateTimePickerFormat.Short };
             p.ValueChanged += (s, e) => { if (!Updating) Push(p.Value); };
-            p.CloseUp += (s, e) => { if (EditValue == null || EditValue is DBNull) Push(p.Value); RaiseClosed(EditValue, true); };
+            p.CloseUp += (s, e) => { if (EditValue == null || EditValue is DBNull) Push(p.Value); RaiseClosed(); };
             p.DropDown += (s, e) => RaisePopup();
             p.KeyDown += (s, e) =>
             {
@@ -454,7 +414,7 @@ namespace DevExpress.XtraEditors
                 int dp = p.Mask.DecimalPlaces;
                 if (dp < 0 && p.DisplayFormat.FormatType == FormatType.Numeric && p.DisplayFormat.FormatString.Length > 1
                     && int.TryParse(p.DisplayFormat.FormatString.Substring(1), out int f)) dp = f;
-                n.DecimalPlaces = !p.IsFloatValue ? 0 : dp >= 0 ? Math.Min(dp, 10) : 2;
+                n.DecimalPlaces = dp >= 0 ? Math.Min(dp, 10) : 2;
                 n.ThousandsSeparator = (p.Mask.EditMask ?? "").StartsWith("n", StringComparison.OrdinalIgnoreCase);
                 n.ReadOnly = p.ReadOnly;
                 n.InterceptArrowKeys = !p.ReadOnly;
@@ -556,7 +516,7 @@ namespace DevExpress.XtraEditors
         }
     }
 
-    /// <summary>Shows Properties.PopupControl under the editor; QueryResultValue gives the EditValue on close.</summary>
+    /// <summary>Shows Properties.PopupControl under the editor.</summary>
     public class PopupContainerEdit : PopupBaseEdit
     {
         ToolStripDropDown drop;
@@ -587,7 +547,6 @@ namespace DevExpress.XtraEditors
             drop = new ToolStripDropDown { AutoClose = Properties.CloseOnOuterMouseClick, Padding = Padding.Empty };
             var host = new ToolStripControlHost(content) { AutoSize = false, Size = content.Size, Margin = Padding.Empty, Padding = Padding.Empty };
             drop.Items.Add(host);
-            drop.Closing += (s, e) => { if (e.CloseReason != ToolStripDropDownCloseReason.CloseCalled && !RaiseQueryCloseUp()) e.Cancel = true; };
             drop.Closed += (s, e) => AfterClose();
             RaisePopup();
             drop.Show(this, new Point(0, Height));
@@ -595,22 +554,17 @@ namespace DevExpress.XtraEditors
 
         void AfterClose()
         {
-            var r = new QueryResultValueEventArgs { Value = EditValue };
-            QueryResultValue?.Invoke(this, r);
-            Properties.RaiseQueryResultValue(this, r);
             var content = PopupContent;
             if (drop != null) { drop.Items.Clear(); drop.Dispose(); drop = null; }
             if (content != null) content.Visible = false;
             OnPopupClosed();
-            EditValue = r.Value;
-            RaiseClosed(EditValue, true);
+            RaiseClosed();
         }
 
         protected virtual void OnPopupClosed() { }
 
         public override void ClosePopup() { if (drop != null) drop.Close(ToolStripDropDownCloseReason.CloseCalled); }
 
-        public event QueryResultValueEventHandler QueryResultValue;
     }
 
     /// <summary>A text of checked values ("a, b") edited through a checked list.</summary>
@@ -666,8 +620,6 @@ namespace DevExpress.XtraEditors
             EditValue = value;
         }
 
-        public void CheckAll() { foreach (var i in Properties.Items) i.CheckState = CheckState.Checked; RefreshEditValue(); }
-        public void UnCheckAll() { foreach (var i in Properties.Items) i.CheckState = CheckState.Unchecked; RefreshEditValue(); }
 
         public override string GetDisplayText()
         {

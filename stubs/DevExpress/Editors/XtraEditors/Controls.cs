@@ -20,19 +20,11 @@ namespace DevExpress.XtraEditors
         public FormBorderEffect FormBorderEffect { get; set; }
         public ImageLayout BackgroundImageLayoutStore { get => BackgroundImageLayout; set => BackgroundImageLayout = value; }
         public Image BackgroundImageStore { get => BackgroundImage; set => BackgroundImage = value; }
-        public DefaultBoolean AllowFormSkin { get; set; }
-        public string HtmlText { get => Text; set => Text = value; }
     }
 
     public class XtraUserControl : UserControl
     {
         public XtraUserControl() { Appearance.Changed += (s, e) => Appearance.ApplyTo(this); }
-        public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-    }
-
-    public class XtraScrollableControl : ScrollableControl
-    {
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
     }
@@ -53,9 +45,6 @@ namespace DevExpress.XtraEditors
             => MessageBox.Show(owner, text, caption, buttons, icon);
         public static DialogResult Show(IWin32Window owner, string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon, MessageBoxDefaultButton defaultButton)
             => MessageBox.Show(owner, text, caption, buttons, icon, defaultButton);
-        public static DialogResult Show(UserLookAndFeel lookAndFeel, string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon)
-            => MessageBox.Show(text, caption, buttons, icon);
-        public static bool AllowHtmlText { get; set; }
     }
 
     public class LabelControl : Label
@@ -66,7 +55,6 @@ namespace DevExpress.XtraEditors
         LabelAutoSizeMode autoSizeMode;
         public new LabelAutoSizeMode AutoSizeMode { get => autoSizeMode; set { autoSizeMode = value; AutoSize = value != LabelAutoSizeMode.None && value != LabelAutoSizeMode.Vertical; } }
         public ImageAlignToText ImageAlignToText { get; set; }
-        public DefaultBoolean AllowHtmlString { get; set; }
         public DefaultBoolean AllowHtmlTextInToolTip { get; set; }
         public LineLocation LineLocation { get; set; }
         public LabelLineOrientation LineOrientation { get; set; }
@@ -76,7 +64,6 @@ namespace DevExpress.XtraEditors
         public new BorderStyles BorderStyle { get; set; }
         public string ToolTip { get; set; }
         public SuperToolTip SuperTip { get; set; }
-        public bool ShowLineShadow { get; set; }
 
         void ApplyAppearance()
         {
@@ -86,8 +73,6 @@ namespace DevExpress.XtraEditors
             TextAlign = h == HorzAlignment.Center ? ContentAlignment.MiddleCenter : h == HorzAlignment.Far ? ContentAlignment.MiddleRight : ContentAlignment.MiddleLeft;
         }
     }
-
-    public class HyperlinkLabelControl : LabelControl { }
 
     public class SimpleButton : Button
     {
@@ -105,8 +90,6 @@ namespace DevExpress.XtraEditors
         public SuperToolTip SuperTip { get; set; }
         public object StyleController { get; set; }
         public bool AllowFocus { get => TabStop; set => TabStop = value; }
-        public int ImageIndex2 { get; set; }
-        public object ImageList2 { get; set; }
 
         void ApplyImageLocation()
         {
@@ -151,26 +134,49 @@ namespace DevExpress.XtraEditors
             set { borderStyle = value; base.BorderStyle = value == BorderStyles.NoBorder ? System.Windows.Forms.BorderStyle.None : System.Windows.Forms.BorderStyle.FixedSingle; }
         }
         public ContentAlignment ContentImageAlignment { get; set; }
-        public Image ContentImage { get; set; }
     }
 
-    public class GroupControl : GroupBox, ISupportInitialize
+    /// <summary>A panel with a frame and a caption bar on top (children keep the places the designer gave them).</summary>
+    public class GroupControl : Panel, ISupportInitialize
     {
+        const int CaptionHeight = 21;
         void ISupportInitialize.BeginInit() { }
         void ISupportInitialize.EndInit() { }
-        string caption = "";
         bool showCaption = true;
-        public GroupControl() { Appearance.Changed += (s, e) => Appearance.ApplyTo(this); }
+        BorderStyles borderStyle;
+
+        public GroupControl()
+        {
+            SetStyle(ControlStyles.ResizeRedraw | ControlStyles.OptimizedDoubleBuffer | ControlStyles.AllPaintingInWmPaint, true);
+            Padding = new Padding(2, CaptionHeight, 2, 2);
+            Appearance.Changed += (s, e) => Appearance.ApplyTo(this);
+            AppearanceCaption.Changed += (s, e) => Invalidate();
+        }
+
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-        public bool ShowCaption { get => showCaption; set { showCaption = value; base.Text = value ? caption : ""; } }
-        public override string Text { get => caption; set { caption = value ?? ""; base.Text = showCaption ? caption : ""; } }
-        public BorderStyles BorderStyle { get; set; }
+        public bool ShowCaption { get => showCaption; set { showCaption = value; Padding = new Padding(2, value ? CaptionHeight : 2, 2, 2); Invalidate(); } }
+        public override string Text { get => base.Text; set { base.Text = value; Invalidate(); } }
+        public new BorderStyles BorderStyle { get => borderStyle; set { borderStyle = value; Invalidate(); } }
+
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            base.OnPaint(e);
+            var r = ClientRectangle;
+            if (borderStyle != BorderStyles.NoBorder) ControlPaint.DrawBorder(e.Graphics, r, SystemColors.ControlDark, ButtonBorderStyle.Solid);
+            if (!showCaption) return;
+            var cap = new Rectangle(r.X + 1, r.Y + 1, r.Width - 2, CaptionHeight - 2);
+            var back = AppearanceCaption.BackColor.IsEmpty ? SystemColors.ControlLight : AppearanceCaption.BackColor;
+            using (var b = new SolidBrush(back)) e.Graphics.FillRectangle(b, cap);
+            var font = AppearanceCaption.Options.UseFont && AppearanceCaption.Font != null ? AppearanceCaption.Font : Font;
+            var fore = AppearanceCaption.ForeColor.IsEmpty ? ForeColor : AppearanceCaption.ForeColor;
+            TextRenderer.DrawText(e.Graphics, Text, font, new Rectangle(cap.X + 4, cap.Y, cap.Width - 8, cap.Height), fore,
+                TextFormatFlags.VerticalCenter | TextFormatFlags.Left | TextFormatFlags.EndEllipsis);
+        }
         public Locations CaptionLocation { get; set; }
         public GroupElementLocation CaptionImageLocation { get; set; }
         public ContentAlignment ContentImageAlignment { get; set; }
-        public Image CaptionImage { get; set; }
     }
 
     /// <summary>Holds the control a PopupContainerEdit drops down; hidden until then.</summary>
@@ -182,7 +188,6 @@ namespace DevExpress.XtraEditors
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         public new BorderStyles BorderStyle { get; set; }
         public ContentAlignment ContentImageAlignment { get; set; }
-        public PopupContainerEdit OwnerEdit { get; set; }
     }
 
     /// <summary>Two panels with a splitter; Horizontal puts them side by side.</summary>
@@ -217,7 +222,6 @@ namespace DevExpress.XtraEditors
             set { visibility = value; Panel2Collapsed = value == SplitPanelVisibility.Panel1; Panel1Collapsed = value == SplitPanelVisibility.Panel2; }
         }
         public bool Collapsed { get => Panel1Collapsed || Panel2Collapsed; set { if (fixedPanel == SplitFixedPanel.Panel2) Panel2Collapsed = value; else Panel1Collapsed = value; } }
-        public bool IsSplitterFixed2 { get => IsSplitterFixed; set => IsSplitterFixed = value; }
 
         void ApplyPosition()
         {
@@ -230,12 +234,10 @@ namespace DevExpress.XtraEditors
         protected override void OnSizeChanged(EventArgs e) { base.OnSizeChanged(e); ApplyPosition(); }
     }
 
-    public class SplitGroupPanel : Panel
+    /// <summary>One side of a SplitContainerControl: a group without a caption unless ShowCaption is set.</summary>
+    public class SplitGroupPanel : GroupControl
     {
-        public SplitGroupPanel() { Dock = DockStyle.Fill; Appearance.Changed += (s, e) => Appearance.ApplyTo(this); }
-        public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public bool ShowCaption { get; set; }
-        public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
+        public SplitGroupPanel() { Dock = DockStyle.Fill; ShowCaption = false; }
     }
 
     /// <summary>Shared appearance of editors: kept, and ignored.</summary>

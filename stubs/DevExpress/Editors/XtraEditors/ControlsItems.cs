@@ -15,14 +15,14 @@ namespace DevExpress.XtraEditors.Controls
         public EditorButton() : this(ButtonPredefines.Ellipsis) { IsDefaultButton = true; }
 
         /// <summary>Made without a kind: the editor's own button (a spin or drop-down arrow, "..." on a ButtonEdit).</summary>
-        public bool IsDefaultButton { get; set; }
+        internal bool IsDefaultButton { get; }
 
         public EditorButton(ButtonPredefines kind, string caption = "", int width = -1, bool enabled = true, bool visible = true,
             bool isLeft = false, ImageLocation imageLocation = ImageLocation.MiddleCenter, Image image = null,
             KeyShortcut shortcut = null, AppearanceObject appearance = null, string toolTip = "", object tag = null,
             SuperToolTip superTip = null, bool enableImageTransparency = true)
         {
-            Kind = kind; Caption = caption; Width = width; Enabled = enabled; Visible = visible; IsLeft = isLeft;
+            Kind = kind; Caption = caption; Width = width; Enabled = enabled; Visible = visible;
             ImageLocation = imageLocation; Image = image; Shortcut = shortcut ?? KeyShortcut.Empty;
             Appearance = appearance ?? new AppearanceObject(); ToolTip = toolTip; Tag = tag; SuperTip = superTip;
         }
@@ -32,7 +32,6 @@ namespace DevExpress.XtraEditors.Controls
         public int Width { get; set; }
         public bool Enabled { get; set; }
         public bool Visible { get; set; }
-        public bool IsLeft { get; set; }
         public ImageLocation ImageLocation { get; set; }
         public Image Image { get; set; }
         public KeyShortcut Shortcut { get; set; }
@@ -85,6 +84,7 @@ namespace DevExpress.XtraEditors.Controls
         public LookUpColumnInfo() : this("") { }
         public LookUpColumnInfo(string fieldName, string caption) : this(fieldName, caption, 20) { }
         public LookUpColumnInfo(string fieldName, int width) : this(fieldName, fieldName, width) { }
+        public LookUpColumnInfo(string fieldName, int width, string caption) : this(fieldName, caption, width) { }
 
         public LookUpColumnInfo(string fieldName, string caption = null, int width = 20, FormatType formatType = FormatType.None,
             string formatString = "", bool visible = true, HorzAlignment alignment = HorzAlignment.Default,
@@ -114,7 +114,6 @@ namespace DevExpress.XtraEditors.Controls
         {
             get { foreach (var c in this) if (string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)) return c; return null; }
         }
-        public int VisibleCount { get { int n = 0; foreach (var c in this) if (c.Visible) n++; return n; } }
     }
 
     public class RadioGroupItem
@@ -151,6 +150,8 @@ namespace DevExpress.XtraEditors.Controls
         public CheckedListBoxItem(object value, bool isChecked) : this(value, null, isChecked ? CheckState.Checked : CheckState.Unchecked) { }
         public CheckedListBoxItem(object value, string description, CheckState checkState)
         { Value = value; Description = description; CheckState = checkState; }
+        public CheckedListBoxItem(object value, string description, CheckState checkState, bool enabled)
+            : this(value, description, checkState) { Enabled = enabled; }
         public object Value { get; set; }
         public string Description { get; set; }
         public CheckState CheckState { get; set; }
@@ -204,29 +205,4 @@ namespace DevExpress.XtraEditors.Controls
     }
 
     public delegate void BaseContainerValidateEditorEventHandler(object sender, BaseContainerValidateEditorEventArgs e);
-
-    public class CustomDisplayTextEventArgs : EventArgs
-    {
-        public CustomDisplayTextEventArgs(object value, string displayText) { Value = value; DisplayText = displayText; }
-        public object Value { get; }
-        public string DisplayText { get; set; }
-    }
-
-    public delegate void CustomDisplayTextEventHandler(object sender, CustomDisplayTextEventArgs e);
-
-    public class QueryResultValueEventArgs : EventArgs
-    {
-        public object Value { get; set; }
-    }
-
-    public delegate void QueryResultValueEventHandler(object sender, QueryResultValueEventArgs e);
-
-    public class CloseUpEventArgs : EventArgs
-    {
-        public CloseUpEventArgs(object value, bool accept) { Value = value; AcceptValue = accept; }
-        public object Value { get; set; }
-        public bool AcceptValue { get; set; }
-    }
-
-    public delegate void CloseUpEventHandler(object sender, CloseUpEventArgs e);
 }

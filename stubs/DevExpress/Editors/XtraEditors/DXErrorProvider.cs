@@ -11,13 +11,7 @@ namespace DevExpress.XtraEditors.DXErrorProvider
     {
         public string ErrorText { get; set; } = "";
         public ErrorType ErrorType { get; set; }
-        public bool CaseSensitive { get; set; }
         public abstract bool Validate(Control control, object value);
-    }
-
-    public class ValidationRule : ValidationRuleBase
-    {
-        public override bool Validate(Control control, object value) => true;
     }
 
     public class ConditionValidationRule : ValidationRuleBase
@@ -82,35 +76,17 @@ namespace DevExpress.XtraEditors.DXErrorProvider
         }
     }
 
-    public class DXErrorProvider : Component
-    {
-        readonly ErrorProvider provider = new ErrorProvider { BlinkStyle = ErrorBlinkStyle.NeverBlink };
-        public DXErrorProvider() { }
-        public DXErrorProvider(IContainer container) { container?.Add(this); }
-        public ContainerControl ContainerControl { get => provider.ContainerControl; set => provider.ContainerControl = value; }
-        public void SetError(Control control, string text) => provider.SetError(control, text ?? "");
-        public void SetError(Control control, string text, ErrorType type) => provider.SetError(control, text ?? "");
-        public string GetError(Control control) => provider.GetError(control);
-        public void ClearErrors() => provider.Clear();
-        public bool HasErrors => false;
-        public void SetIconAlignment(Control control, ErrorIconAlignment alignment) => provider.SetIconAlignment(control, alignment);
-        protected override void Dispose(bool disposing) { if (disposing) provider.Dispose(); base.Dispose(disposing); }
-    }
-
     public class DXValidationProvider : Component, ISupportInitialize
     {
         void ISupportInitialize.BeginInit() { }
         void ISupportInitialize.EndInit() { }
         readonly Dictionary<Control, ValidationRuleBase> rules = new Dictionary<Control, ValidationRuleBase>();
         readonly ErrorProvider provider = new ErrorProvider { BlinkStyle = ErrorBlinkStyle.NeverBlink };
-        readonly List<Control> invalid = new List<Control>();
 
         public DXValidationProvider() { }
         public DXValidationProvider(IContainer container) { container?.Add(this); }
 
         public ValidationMode ValidationMode { get; set; }
-        public event ValidationFailedEventHandler ValidationFailed;
-        public event ValidationSucceededEventHandler ValidationSucceeded;
 
         public void SetValidationRule(Control control, ValidationRuleBase rule)
         {
@@ -119,8 +95,6 @@ namespace DevExpress.XtraEditors.DXErrorProvider
             rules[control] = rule;
         }
 
-        public ValidationRuleBase GetValidationRule(Control control) => control != null && rules.TryGetValue(control, out var r) ? r : null;
-
         public void SetIconAlignment(Control control, ErrorIconAlignment alignment) => provider.SetIconAlignment(control, alignment);
 
         static object ValueOf(Control c) => c is BaseEdit b ? b.EditValue : c.Text;
@@ -128,42 +102,20 @@ namespace DevExpress.XtraEditors.DXErrorProvider
         /// <summary>Checks every rule; a failing control gets its error icon. True when all pass.</summary>
         public bool Validate()
         {
-            invalid.Clear();
+            bool all = true;
             foreach (var kv in rules)
-                if (!Validate(kv.Key)) invalid.Add(kv.Key);
-            return invalid.Count == 0;
+                if (!Validate(kv.Key)) all = false;
+            return all;
         }
 
         public bool Validate(Control control)
         {
             if (!rules.TryGetValue(control, out var rule)) return true;
-            bool ok = !control.Enabled && false || rule.Validate(control, ValueOf(control));
+            bool ok = rule.Validate(control, ValueOf(control));
             provider.SetError(control, ok ? "" : rule.ErrorText);
-            if (ok) ValidationSucceeded?.Invoke(this, new ValidationSucceededEventArgs(control));
-            else ValidationFailed?.Invoke(this, new ValidationFailedEventArgs(control, rule.ErrorText));
             return ok;
         }
 
-        public IList<Control> GetInvalidControls() => invalid.ToArray();
-        public void RemoveControlError(Control control) => provider.SetError(control, "");
-        public void ClearErrors() => provider.Clear();
         protected override void Dispose(bool disposing) { if (disposing) provider.Dispose(); base.Dispose(disposing); }
     }
-
-    public class ValidationFailedEventArgs : EventArgs
-    {
-        public ValidationFailedEventArgs(Control control, string errorText) { InvalidControl = control; ErrorText = errorText; }
-        public Control InvalidControl { get; }
-        public string ErrorText { get; set; }
-    }
-
-    public delegate void ValidationFailedEventHandler(object sender, ValidationFailedEventArgs e);
-
-    public class ValidationSucceededEventArgs : EventArgs
-    {
-        public ValidationSucceededEventArgs(Control control) { ValidControl = control; }
-        public Control ValidControl { get; }
-    }
-
-    public delegate void ValidationSucceededEventHandler(object sender, ValidationSucceededEventArgs e);
 }

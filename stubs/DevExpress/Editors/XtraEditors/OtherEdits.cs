@@ -36,18 +36,15 @@ namespace DevExpress.XtraEditors
         {
             base.OnEditValueChanged(e);
             CheckedChanged?.Invoke(this, EventArgs.Empty);
-            CheckStateChanged?.Invoke(this, EventArgs.Empty);
             Properties.RaiseCheckedChanged(this);
         }
 
-        public event EventHandler CheckedChanged, CheckStateChanged;
+        public event EventHandler CheckedChanged;
 
         protected override void ApplyProperties()
         {
             base.ApplyProperties();
             Box.Text = Properties.Caption;
-            Box.ThreeState = Properties.AllowGrayed;
-            Box.Appearance = Properties.CheckStyle == CheckStyles.Radio ? Appearance.Normal : Appearance.Normal;
         }
 
         protected override void ShowValue(object value)
@@ -59,7 +56,6 @@ namespace DevExpress.XtraEditors
         public bool Checked { get => Properties.GetCheckState(EditValue) == CheckState.Checked; set => EditValue = value ? Properties.ValueChecked : Properties.ValueUnchecked; }
         public CheckState CheckState { get => Properties.GetCheckState(EditValue); set => EditValue = Properties.GetValueByState(value); }
         public override string Text { get => Properties.Caption; set => Properties.Caption = value; }
-        public void Toggle() => Checked = !Checked;
     }
 
     public class RadioGroup : BaseEdit
@@ -197,8 +193,6 @@ namespace DevExpress.XtraEditors
         }
 
         public int Position { get => Bar.Value; set => EditValue = Math.Max(Properties.Minimum, Math.Min(Properties.Maximum, value)); }
-        public void PerformStep() => Position += Properties.Step;
-        public void Increment(int value) => Position += value;
     }
 
     public class MarqueeProgressBarControl : BaseEdit

@@ -22,7 +22,6 @@ namespace DevExpress.XtraEditors.Repository
         public object Tag { get; set; }
         public bool AutoHeight { get; set; } = true;
         public bool ReadOnly { get => readOnly; set { readOnly = value; OnPropertiesChanged(); } }
-        public bool AllowFocused { get; set; } = true;
         public bool UseParentBackground { get; set; }
         public string NullText { get; set; } = "";
         public AccessibleRole AccessibleRole { get; set; }
@@ -42,10 +41,9 @@ namespace DevExpress.XtraEditors.Repository
 
         public event EventHandler EditValueChanged;
         public event ChangingEventHandler EditValueChanging;
-        public event EventHandler Enter, Leave, Click, DoubleClick, Validating;
+        public event EventHandler Enter, Leave, Click, DoubleClick;
         public event KeyPressEventHandler KeyPress;
         public event KeyEventHandler KeyDown, KeyUp;
-        public event CustomDisplayTextEventHandler CustomDisplayText;
 
         internal void RaiseEditValueChanged(object sender) => EditValueChanged?.Invoke(sender, EventArgs.Empty);
         internal void RaiseEditValueChanging(object sender, ChangingEventArgs e) => EditValueChanging?.Invoke(sender, e);
@@ -56,27 +54,15 @@ namespace DevExpress.XtraEditors.Repository
         internal void RaiseKeyPress(object sender, KeyPressEventArgs e) => KeyPress?.Invoke(sender, e);
         internal void RaiseKeyDown(object sender, KeyEventArgs e) => KeyDown?.Invoke(sender, e);
         internal void RaiseKeyUp(object sender, KeyEventArgs e) => KeyUp?.Invoke(sender, e);
-        internal void RaiseValidating(object sender) => Validating?.Invoke(sender, EventArgs.Empty);
 
         /// <summary>Tells the owning editor to show itself again after a setting changed.</summary>
         protected void OnPropertiesChanged() => OwnerEdit?.OnPropertiesChanged();
 
-        /// <summary>The text shown for a value: DisplayFormat applied, then CustomDisplayText.</summary>
-        public virtual string GetDisplayText(object editValue)
-        {
-            string text = FormatValue(editValue);
-            if (CustomDisplayText != null)
-            {
-                var e = new CustomDisplayTextEventArgs(editValue, text);
-                CustomDisplayText(this, e);
-                text = e.DisplayText;
-            }
-            return text;
-        }
+        /// <summary>The text shown for a value (DisplayFormat applied).</summary>
+        public virtual string GetDisplayText(object editValue) => FormatValue(editValue);
 
         protected virtual string FormatValue(object editValue) => DisplayFormat.GetDisplayText(editValue);
 
-        public virtual string EditorTypeName => "TextEdit";
 
         /// <summary>A new editor of this item's kind, sharing these settings' values.</summary>
         public virtual BaseEdit CreateEditor() => new TextEdit();
@@ -112,29 +98,16 @@ namespace DevExpress.XtraEditors.Repository
         }
     }
 
-    /// <summary>A component holding repository items shared by several grids.</summary>
-    public class PersistentRepository : Component
-    {
-        public PersistentRepository() { }
-        public PersistentRepository(IContainer container) { container?.Add(this); }
-        public RepositoryItemCollection Items { get; } = new RepositoryItemCollection();
-    }
-
     public class RepositoryItemTextEdit : RepositoryItem
     {
         int maxLength;
         public MaskProperties Mask { get; } = new MaskProperties();
         public CharacterCasing CharacterCasing { get; set; }
         public bool AllowNullInput { get; set; } = true;
-        public DefaultBoolean AllowNullInputEx { get; set; }
         public int MaxLength { get => maxLength; set { maxLength = value; OnPropertiesChanged(); } }
         public char PasswordChar { get; set; }
-        public bool UseSystemPasswordChar { get; set; }
         public bool NullValuePromptShowForEmptyValue { get; set; }
-        public string NullValuePrompt { get; set; }
         public bool ValidateOnEnterKey { get; set; }
-        public bool HideSelection { get; set; } = true;
-        public override string EditorTypeName => "TextEdit";
         public override BaseEdit CreateEditor() => new TextEdit();
 
         protected override string FormatValue(object editValue)
@@ -152,10 +125,6 @@ namespace DevExpress.XtraEditors.Repository
     {
         public ScrollBars ScrollBars { get; set; } = ScrollBars.Vertical;
         public bool WordWrap { get; set; } = true;
-        public bool AcceptsReturn { get; set; } = true;
-        public bool AcceptsTab { get; set; }
-        public int LinesCount { get; set; }
-        public override string EditorTypeName => "MemoEdit";
         public override BaseEdit CreateEditor() => new MemoEdit();
     }
 
@@ -165,24 +134,9 @@ namespace DevExpress.XtraEditors.Repository
         public EditorButtonCollection Buttons { get; } = new EditorButtonCollection();
         public TextEditStyles TextEditStyle { get; set; }
         public BorderStyles ButtonsStyle { get; set; }
-        public event ButtonPressedEventHandler ButtonClick, ButtonPressed;
-        internal void RaiseButtonClick(object sender, ButtonPressedEventArgs e)
-        {
-            ButtonPressed?.Invoke(sender, e);
-            ButtonClick?.Invoke(sender, e);
-        }
-        public override string EditorTypeName => "ButtonEdit";
+        public event ButtonPressedEventHandler ButtonClick;
+        internal void RaiseButtonClick(object sender, ButtonPressedEventArgs e) => ButtonClick?.Invoke(sender, e);
         public override BaseEdit CreateEditor() => new ButtonEdit();
-    }
-
-    public class RepositoryItemHyperLinkEdit : RepositoryItemButtonEdit
-    {
-        public string Caption { get; set; }
-        public bool SingleClick { get; set; }
-        public event EventHandler OpenLink;
-        internal void RaiseOpenLink(object sender) => OpenLink?.Invoke(sender, EventArgs.Empty);
-        public override string EditorTypeName => "HyperLinkEdit";
-        public override BaseEdit CreateEditor() => new HyperLinkEdit();
     }
 
     public class RepositoryItemBreadCrumbEdit : RepositoryItemButtonEdit { }
@@ -200,27 +154,17 @@ namespace DevExpress.XtraEditors.Repository
         public Size PopupFormSize { get; set; }
         public Size PopupFormMinSize { get; set; }
         public bool PopupSizeable { get; set; } = true;
-        public bool ImmediatePopup { get; set; }
         public HighlightStyle HighlightedItemStyle { get; set; }
-        public int DropDownRows { get; set; } = 7;
-        public event CancelEventHandler QueryPopUp, QueryCloseUp;
-        public event EventHandler Popup, Closed;
-        public event CloseUpEventHandler CloseUp;
+        public event CancelEventHandler QueryPopUp;
+        public event EventHandler Popup;
         internal void RaiseQueryPopUp(object sender, CancelEventArgs e) => QueryPopUp?.Invoke(sender, e);
-        internal void RaiseQueryCloseUp(object sender, CancelEventArgs e) => QueryCloseUp?.Invoke(sender, e);
         internal void RaisePopup(object sender) => Popup?.Invoke(sender, EventArgs.Empty);
-        internal void RaiseCloseUp(object sender, CloseUpEventArgs e) => CloseUp?.Invoke(sender, e);
-        internal void RaiseClosed(object sender) => Closed?.Invoke(sender, EventArgs.Empty);
     }
 
     public class RepositoryItemPopupContainerEdit : RepositoryItemPopupBase
     {
         public PopupContainerControl PopupControl { get; set; }
         public bool ShowPopupCloseButton { get; set; } = true;
-        public event QueryResultValueEventHandler QueryResultValue;
-        public event QueryResultValueEventHandler QueryDisplayText;
-        internal void RaiseQueryResultValue(object sender, QueryResultValueEventArgs e) => QueryResultValue?.Invoke(sender, e);
-        public override string EditorTypeName => "PopupContainerEdit";
         public override BaseEdit CreateEditor() => new PopupContainerEdit();
     }
 
@@ -233,17 +177,10 @@ namespace DevExpress.XtraEditors.Repository
         public bool AutoComplete { get; set; } = true;
         public event EventHandler SelectedIndexChanged, SelectedValueChanged;
         internal void RaiseSelectedIndexChanged(object sender) { SelectedIndexChanged?.Invoke(sender, EventArgs.Empty); SelectedValueChanged?.Invoke(sender, EventArgs.Empty); }
-        public override string EditorTypeName => "ComboBoxEdit";
         public override BaseEdit CreateEditor() => new ComboBoxEdit();
     }
 
     public class RepositoryItemFontEdit : RepositoryItemComboBox { }
-
-    public class RepositoryItemImageComboBox : RepositoryItemComboBox
-    {
-        public object SmallImages { get; set; }
-        public object LargeImages { get; set; }
-    }
 
     public class RepositoryItemLookUpEditBase : RepositoryItemPopupBase
     {
@@ -256,7 +193,6 @@ namespace DevExpress.XtraEditors.Repository
         public BestFitMode BestFitMode { get; set; }
         public int PopupWidth { get; set; }
         public bool CaseSensitiveSearch { get; set; }
-        public event ProcessNewValueEventHandler ProcessNewValue;
 
         /// <summary>The rows of DataSource (a DataTable gives its DataRowViews).</summary>
         public IList GetRows()
@@ -318,7 +254,6 @@ namespace DevExpress.XtraEditors.Repository
             return Convert.ToString(GetField(row, displayMember));
         }
 
-        internal void RaiseProcessNewValue(object sender, ProcessNewValueEventArgs e) => ProcessNewValue?.Invoke(sender, e);
     }
 
     public class RepositoryItemLookUpEdit : RepositoryItemLookUpEditBase
@@ -330,8 +265,6 @@ namespace DevExpress.XtraEditors.Repository
         public SearchMode SearchMode { get; set; }
         public HeaderClickMode HeaderClickMode { get; set; }
         public int SortColumnIndex { get; set; }
-        public int AutoSearchColumnIndex { get; set; }
-        public override string EditorTypeName => "LookUpEdit";
         public override BaseEdit CreateEditor() => new LookUpEdit();
     }
 
@@ -345,10 +278,8 @@ namespace DevExpress.XtraEditors.Repository
         public string ValueMember { get; set; } = "";
         public char SeparatorChar { get; set; } = ',';
         public string SelectAllItemCaption { get; set; } = "(Select All)";
-        public bool SelectAllItemVisible { get; set; } = true;
         public bool ShowButtons { get; set; } = true;
         public bool ForceUpdateEditValue { get; set; }
-        public bool SynchronizeEditValueWithCheckedItems { get; set; } = true;
 
         /// <summary>Items of DataSource (when set) turned into checked-list items.</summary>
         internal void LoadDataSourceItems()
@@ -362,7 +293,6 @@ namespace DevExpress.XtraEditors.Repository
                     Convert.ToString(RepositoryItemLookUpEditBase.GetField(r, DisplayMember))));
         }
 
-        public override string EditorTypeName => "CheckedComboBoxEdit";
         public override BaseEdit CreateEditor() => new CheckedComboBoxEdit();
     }
 
@@ -386,9 +316,6 @@ namespace DevExpress.XtraEditors.Repository
         public DateTime NullDate { get; set; } = DateTime.MinValue;
         public DateTime MinValue { get; set; } = DateTime.MinValue;
         public DateTime MaxValue { get; set; } = DateTime.MinValue;
-        public bool ShowToday { get; set; } = true;
-        public bool ShowClear { get; set; } = true;
-        public override string EditorTypeName => "DateEdit";
         public override BaseEdit CreateEditor() => new DateEdit();
     }
 
@@ -403,15 +330,12 @@ namespace DevExpress.XtraEditors.Repository
         public decimal MinValue { get => minValue; set { minValue = value; OnPropertiesChanged(); } }
         public decimal MaxValue { get => maxValue; set { maxValue = value; OnPropertiesChanged(); } }
         public decimal Increment { get => increment; set { increment = value; OnPropertiesChanged(); } }
-        public bool IsFloatValue { get; set; } = true;
-        public override string EditorTypeName => "SpinEdit";
         public override BaseEdit CreateEditor() => new SpinEdit();
     }
 
     public class RepositoryItemTimeEdit : RepositoryItemBaseSpinEdit
     {
         public RepositoryItemTimeEdit() { Mask.EditMask = "T"; }
-        public override string EditorTypeName => "TimeEdit";
         public override BaseEdit CreateEditor() => new TimeEdit();
     }
 
@@ -426,7 +350,6 @@ namespace DevExpress.XtraEditors.Repository
         public HorzAlignment ColorAlignment { get; set; }
         public bool StoreColorAsInteger { get; set; }
         public ColorText ColorText { get; set; }
-        public override string EditorTypeName => "ColorEdit";
         public override BaseEdit CreateEditor() => new ColorEdit();
     }
 
@@ -442,11 +365,9 @@ namespace DevExpress.XtraEditors.Repository
         public object ValueUnchecked { get; set; } = false;
         public object ValueGrayed { get; set; }
         public StyleIndeterminate NullStyle { get; set; }
-        public bool AllowGrayed { get; set; }
         public bool AutoWidth { get; set; }
         public string DisplayValueChecked { get; set; }
         public string DisplayValueUnchecked { get; set; }
-        public string DisplayValueGrayed { get; set; }
         public HorzAlignment GlyphAlignment { get; set; }
         public event EventHandler CheckedChanged;
         internal void RaiseCheckedChanged(object sender) => CheckedChanged?.Invoke(sender, EventArgs.Empty);
@@ -457,7 +378,7 @@ namespace DevExpress.XtraEditors.Repository
             if (RepositoryItemLookUpEditBase.SameKey(value, ValueChecked)) return CheckState.Checked;
             if (RepositoryItemLookUpEditBase.SameKey(value, ValueUnchecked)) return CheckState.Unchecked;
             if (value is bool b) return b ? CheckState.Checked : CheckState.Unchecked;
-            if (value == null || value is DBNull) return AllowGrayed ? CheckState.Indeterminate : CheckState.Unchecked;
+            if (value == null || value is DBNull) return NullStyle == StyleIndeterminate.Unchecked ? CheckState.Unchecked : CheckState.Indeterminate;
             try { return Convert.ToDecimal(value) != 0 ? CheckState.Checked : CheckState.Unchecked; } catch (Exception) { }
             return CheckState.Indeterminate;
         }
@@ -473,7 +394,6 @@ namespace DevExpress.XtraEditors.Repository
             return st == CheckState.Checked ? "True" : st == CheckState.Unchecked ? "False" : "";
         }
 
-        public override string EditorTypeName => "CheckEdit";
         public override BaseEdit CreateEditor() => new CheckEdit();
     }
 
@@ -490,7 +410,6 @@ namespace DevExpress.XtraEditors.Repository
             int i = Items.GetItemIndexByValue(editValue);
             return i < 0 ? "" : Items[i].Description;
         }
-        public override string EditorTypeName => "RadioGroup";
         public override BaseEdit CreateEditor() => new RadioGroup();
     }
 
@@ -502,9 +421,7 @@ namespace DevExpress.XtraEditors.Repository
         public CameraMenuItemVisibility ShowCameraMenuItem { get; set; }
         public Image InitialImage { get; set; }
         public int CustomHeight { get; set; }
-        public bool ShowMenu { get; set; } = true;
         protected override string FormatValue(object editValue) => "";
-        public override string EditorTypeName => "PictureEdit";
         public override BaseEdit CreateEditor() => new PictureEdit();
     }
 
@@ -513,9 +430,6 @@ namespace DevExpress.XtraEditors.Repository
         public ProgressKind ProgressKind { get; set; }
         public ProgressViewStyle ProgressViewStyle { get; set; }
         public bool ShowTitle { get; set; }
-        public bool PercentView { get; set; } = true;
-        public Color StartColor { get; set; }
-        public Color EndColor { get; set; }
     }
 
     public class RepositoryItemProgressBar : RepositoryItemBaseProgressBar
@@ -524,7 +438,6 @@ namespace DevExpress.XtraEditors.Repository
         public int Minimum { get => minimum; set { minimum = value; OnPropertiesChanged(); } }
         public int Maximum { get => maximum; set { maximum = value; OnPropertiesChanged(); } }
         public int Step { get => step; set { step = value; OnPropertiesChanged(); } }
-        public override string EditorTypeName => "ProgressBarControl";
         public override BaseEdit CreateEditor() => new ProgressBarControl();
     }
 
@@ -533,7 +446,6 @@ namespace DevExpress.XtraEditors.Repository
         public int MarqueeAnimationSpeed { get; set; } = 100;
         public bool Stopped { get; set; }
         public DevExpress.Utils.Drawing.ProgressAnimationMode ProgressAnimationMode { get; set; }
-        public override string EditorTypeName => "MarqueeProgressBarControl";
         public override BaseEdit CreateEditor() => new MarqueeProgressBarControl();
     }
 
@@ -562,21 +474,14 @@ namespace DevExpress.XtraEditors.Repository
 
     public class RichTextExportOptions
     {
-        public object PlainText { get; set; }
-        public object Html { get; set; }
+        public RichTextPlainTextExportOptions PlainText { get; } = new RichTextPlainTextExportOptions();
     }
-}
 
-namespace DevExpress.XtraEditors.Controls
-{
-    public class ProcessNewValueEventArgs : EventArgs
+    public class RichTextPlainTextExportOptions
     {
-        public ProcessNewValueEventArgs(object displayValue) { DisplayValue = displayValue; }
-        public object DisplayValue { get; set; }
-        public bool Handled { get; set; }
+        /// <summary>A DevExpress.XtraRichEdit value, kept as set.</summary>
+        public object ExportFinalParagraphMark { get; set; }
     }
-
-    public delegate void ProcessNewValueEventHandler(object sender, ProcessNewValueEventArgs e);
 }
 
 namespace DevExpress.XtraEditors.Mask
@@ -589,13 +494,11 @@ namespace DevExpress.XtraEditors.Mask
         public AutoCompleteType AutoComplete { get; set; }
         public bool BeepOnError { get; set; }
         public bool ShowPlaceHolders { get; set; } = true;
-        public bool SaveLiteral { get; set; } = true;
-        public bool IgnoreMaskBlank { get; set; } = true;
         public char PlaceHolder { get; set; } = '_';
         public System.Globalization.CultureInfo Culture { get; set; }
 
         /// <summary>Decimal places an "n2"/"f3"/"#,##0.00" mask asks for (-1 when it says nothing).</summary>
-        public int DecimalPlaces
+        internal int DecimalPlaces
         {
             get
             {

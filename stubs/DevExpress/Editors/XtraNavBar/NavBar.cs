@@ -26,17 +26,14 @@ namespace DevExpress.XtraNavBar
         public string Name { get; set; } = "";
         public object Tag { get; set; }
         public Image SmallImage { get; set; }
-        public Image LargeImage { get; set; }
         public bool Enabled { get; set; } = true;
         public bool Visible { get; set; } = true;
         public string Hint { get; set; }
-        public event NavBarLinkEventHandler LinkClicked, LinkPressed;
+        public event NavBarLinkEventHandler LinkClicked;
         internal event EventHandler Changed;
         internal void RaiseLinkClicked(NavBarItemLink link)
         {
-            var e = new NavBarLinkEventArgs(link);
-            LinkPressed?.Invoke(this, e);
-            LinkClicked?.Invoke(this, e);
+            LinkClicked?.Invoke(this, new NavBarLinkEventArgs(link));
         }
     }
 
@@ -73,8 +70,6 @@ namespace DevExpress.XtraNavBar
         public NavBarGroupStyle GroupStyle { get; set; }
         public NavLinkCollection ItemLinks { get; }
         public object Tag { get; set; }
-        public Image SmallImage { get; set; }
-        public Image LargeImage { get; set; }
         internal NavBarControl NavBar;
         internal void OnChanged() => NavBar?.Rebuild();
     }
@@ -99,7 +94,6 @@ namespace DevExpress.XtraNavBar
     public class NavPaneOptions
     {
         public int ExpandedWidth { get; set; }
-        public bool ShowExpandButton { get; set; } = true;
     }
 
     public class NavBarControl : Panel, ISupportInitialize

@@ -70,14 +70,6 @@ namespace DevExpress.XtraTab
 
     public delegate void TabPageChangedEventHandler(object sender, TabPageChangedEventArgs e);
 
-    public class TabPageChangingEventArgs : TabPageChangedEventArgs
-    {
-        public TabPageChangingEventArgs(XtraTabPage prevPage, XtraTabPage page) : base(prevPage, page) { }
-        public bool Cancel { get; set; }
-    }
-
-    public delegate void TabPageChangingEventHandler(object sender, TabPageChangingEventArgs e);
-
     public class XtraTabControl : TabControl, ISupportInitialize
     {
         XtraTabPage current;
@@ -141,8 +133,6 @@ namespace DevExpress.XtraTab
         }
 
         public event TabPageChangedEventHandler SelectedPageChanged;
-        public event TabPageChangingEventHandler SelectedPageChanging;
-        public event EventHandler CloseButtonClick;
 
         /// <summary>Shows or hides a page in the tabs according to PageVisible, keeping the collection's order.</summary>
         internal void SyncPage(XtraTabPage page)
@@ -160,9 +150,7 @@ namespace DevExpress.XtraTab
 
         protected override void OnSelecting(TabControlCancelEventArgs e)
         {
-            var e2 = new TabPageChangingEventArgs(current, e.TabPage as XtraTabPage);
-            SelectedPageChanging?.Invoke(this, e2);
-            if (e2.Cancel || (e.TabPage is XtraTabPage p && !p.PageEnabled)) e.Cancel = true;
+            if (e.TabPage is XtraTabPage p && !p.PageEnabled) e.Cancel = true;
             base.OnSelecting(e);
         }
 

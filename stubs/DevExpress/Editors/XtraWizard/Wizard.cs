@@ -14,26 +14,15 @@ namespace DevExpress.XtraWizard
         bool allowNext = true, allowBack = true;
         public bool AllowNext { get => allowNext; set { allowNext = value; Owner?.UpdateButtons(); } }
         public bool AllowBack { get => allowBack; set { allowBack = value; Owner?.UpdateButtons(); } }
-        public bool AllowCancel { get; set; } = true;
-        public bool AllowFinish { get; set; } = true;
-        public string DescriptionText { get; set; }
         internal WizardControl Owner;
         public BaseWizardPage() { Dock = DockStyle.Fill; Visible = false; }
     }
 
     public class WizardPage : BaseWizardPage { }
 
-    public class WelcomeWizardPage : BaseWizardPage
-    {
-        public string IntroductionText { get; set; }
-        public string ProceedText { get; set; }
-    }
+    public class WelcomeWizardPage : BaseWizardPage { }
 
-    public class CompletionWizardPage : BaseWizardPage
-    {
-        public string FinishText { get; set; }
-        public string ProceedText { get; set; }
-    }
+    public class CompletionWizardPage : BaseWizardPage { }
 
     public class WizardPageCollection : Collection<BaseWizardPage>
     {
@@ -58,15 +47,6 @@ namespace DevExpress.XtraWizard
 
     public delegate void WizardCommandButtonClickEventHandler(object sender, WizardCommandButtonClickEventArgs e);
 
-    public class WizardPageChangedEventArgs : EventArgs
-    {
-        public WizardPageChangedEventArgs(BaseWizardPage prevPage, BaseWizardPage page) { PrevPage = prevPage; Page = page; }
-        public BaseWizardPage PrevPage { get; }
-        public BaseWizardPage Page { get; }
-    }
-
-    public delegate void WizardPageChangedEventHandler(object sender, WizardPageChangedEventArgs e);
-
     public class WizardControl : Control, ISupportInitialize
     {
         internal readonly Panel Body = new Panel { Dock = DockStyle.Fill };
@@ -82,12 +62,7 @@ namespace DevExpress.XtraWizard
             buttons.Controls.AddRange(new Control[] { cancel, next, back });
             back.Click += (s, e) => Step(-1);
             next.Click += (s, e) => Step(+1);
-            cancel.Click += (s, e) =>
-            {
-                var c = new CancelEventArgs();
-                CancelClick?.Invoke(this, c);
-                if (!c.Cancel) FindForm()?.Close();
-            };
+            cancel.Click += (s, e) => FindForm()?.Close();
             UpdateButtons();
         }
 
@@ -96,14 +71,12 @@ namespace DevExpress.XtraWizard
         public string NextText { get; set; } = "&Next >";
         public string PreviousText { get; set; } = "< &Back";
         public string FinishText { get; set; } = "&Finish";
-        public string CancelText { get; set; } = "Cancel";
         public Image Image { get; set; }
         public ImageLayout ImageLayout { get; set; }
         public WizardStyle WizardStyle { get; set; }
 
-        public event WizardCommandButtonClickEventHandler NextClick, PrevClick;
-        public event CancelEventHandler FinishClick, CancelClick;
-        public event WizardPageChangedEventHandler SelectedPageChanged;
+        public event WizardCommandButtonClickEventHandler NextClick;
+        public event CancelEventHandler FinishClick;
 
         public BaseWizardPage SelectedPage
         {
@@ -111,17 +84,13 @@ namespace DevExpress.XtraWizard
             set
             {
                 if (value == null || value == selected) return;
-                var prev = selected;
-                if (prev != null) prev.Visible = false;
+                if (selected != null) selected.Visible = false;
                 selected = value;
                 selected.Visible = true;
                 selected.BringToFront();
                 UpdateButtons();
-                SelectedPageChanged?.Invoke(this, new WizardPageChangedEventArgs(prev, selected));
             }
         }
-
-        public int SelectedPageIndex { get => Pages.IndexOf(selected); set { if (value >= 0 && value < Pages.Count) SelectedPage = Pages[value]; } }
 
         bool IsLast => selected != null && Pages.IndexOf(selected) == Pages.Count - 1;
 
@@ -136,7 +105,7 @@ namespace DevExpress.XtraWizard
                 return;
             }
             var e = new WizardCommandButtonClickEventArgs(selected);
-            if (dir > 0) NextClick?.Invoke(this, e); else PrevClick?.Invoke(this, e);
+            if (dir > 0) NextClick?.Invoke(this, e);
             if (e.Handled) return;
             int i = Pages.IndexOf(selected) + dir;
             if (i >= 0 && i < Pages.Count) SelectedPage = Pages[i];
@@ -144,11 +113,10 @@ namespace DevExpress.XtraWizard
 
         internal void UpdateButtons()
         {
-            back.Text = PreviousText; cancel.Text = CancelText;
+            back.Text = PreviousText; cancel.Text = "Cancel";
             next.Text = IsLast ? FinishText : NextText;
             back.Enabled = selected != null && Pages.IndexOf(selected) > 0 && selected.AllowBack;
-            next.Enabled = selected != null && (IsLast ? selected.AllowFinish : selected.AllowNext);
-            cancel.Enabled = selected == null || selected.AllowCancel;
+            next.Enabled = selected != null && (IsLast || selected.AllowNext);
         }
 
         protected override void OnCreateControl() { base.OnCreateControl(); UpdateButtons(); }

@@ -108,12 +108,12 @@ namespace DevExpress.XtraCharts
     public class SeriesTitle : TitleBase { }
     public class AxisTitle : TitleBase { }
 
-    public class BorderOptions { public DefaultBoolean Visibility { get; set; } public Color Color { get; set; } }
+    public class BorderOptions { public DefaultBoolean Visibility { get; set; } = DefaultBoolean.Default; public Color Color { get; set; } }
 
     public class SeriesLabelBase : ISupportInitialize
     {
         public bool LineVisible { get; set; }
-        public DefaultBoolean LineVisibility { get; set; }
+        public DefaultBoolean LineVisibility { get; set; } = DefaultBoolean.Default;
         public ResolveOverlappingMode ResolveOverlappingMode { get; set; }
         /// <summary>"{V:N2}", "{A}: {VP:P0}" ...</summary>
         public string TextPattern { get; set; } = "";
@@ -148,7 +148,7 @@ namespace DevExpress.XtraCharts
     public class PointSeriesLabel : SeriesLabelBase { }
     public class PieSeriesLabel : SeriesLabelBase { }
 
-    public class AxisLabel { public int Angle { get; set; } public string TextPattern { get; set; } public DefaultBoolean EnableAntialiasing { get; set; } }
+    public class AxisLabel { public int Angle { get; set; } public string TextPattern { get; set; } public DefaultBoolean EnableAntialiasing { get; set; } = DefaultBoolean.Default; }
     public class ScrollingRange { public bool SideMarginsEnabled { get; set; } }
     public class AxisRange { public bool SideMarginsEnabled { get; set; } public ScrollingRange ScrollingRange { get; } = new ScrollingRange(); }
     public class WholeRange { public bool AutoSideMargins { get; set; } }
@@ -222,7 +222,7 @@ namespace DevExpress.XtraCharts
         public SeriesPointCollection Points { get; } = new SeriesPointCollection();
         public SeriesViewBase View { get; set; }
         public SeriesLabelBase Label { get; set; }
-        public DefaultBoolean LabelsVisibility { get; set; }
+        public DefaultBoolean LabelsVisibility { get; set; } = DefaultBoolean.Default;
         public PointOptions PointOptions { get; } = new PointOptions();
         public PointOptions LegendPointOptions { get; } = new PointOptions();
         public string ArgumentDataMember { get; set; } = "";

@@ -104,7 +104,7 @@ namespace DevExpress.XtraReports.UI
 
     public class Formatting
     {
-        public DevExpress.Utils.DefaultBoolean Visible { get; set; }
+        public DevExpress.Utils.DefaultBoolean Visible { get; set; } = DevExpress.Utils.DefaultBoolean.Default;
         public Color ForeColor { get; set; }
         public Color BackColor { get; set; }
         public Font Font { get; set; }

@@ -366,8 +366,14 @@ namespace DevExpress.XtraReports.UI
 
         internal static IList<object> GetRows(object dataSource, string dataMember)
         {
-            if (dataSource is DataSet ds && string.IsNullOrEmpty(dataMember))
-                return ds.Tables.Count == 0 ? new List<object>() : ds.Tables[0].DefaultView.Cast<object>().ToList();
+            if (dataSource is DataSet ds)
+            {
+                // The member's table, or the first table when the member names none of them.
+                var name = (dataMember ?? "").Split('.')[0];
+                var table = ds.Tables.Contains(name) ? ds.Tables[name] : ds.Tables.Count > 0 ? ds.Tables[0] : null;
+                return table == null ? new List<object>() : table.DefaultView.Cast<object>().ToList();
+            }
+            if (dataSource is DataTable dt) return dt.DefaultView.Cast<object>().ToList();
             object list;
             try { list = ListBindingHelper.GetList(dataSource, dataMember ?? ""); }
             catch (ArgumentException) { list = ListBindingHelper.GetList(dataSource); }

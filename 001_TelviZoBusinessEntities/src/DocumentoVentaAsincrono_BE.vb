@@ -1,0 +1,41 @@
+''' <summary>
+''' Venta hecha en una tienda que llega por la cola venta_asincrona como JSON. Lleva los campos de
+''' cabecera de Documento_Transaccion_BE y sus lineas; los nombres siguen la escritura con que el
+''' consumidor C# (RabbitMQ) los lee (Idpersona, idSucursal, Maquina_creacion), que C# distingue
+''' por mayusculas.
+''' </summary>
+Public Class DocumentoVentaAsincrono_BE
+
+    Public Property Codigo_Documento As String
+    Public Property Numero_Serie As Integer
+    Public Property Numero_Documento As Integer
+    Public Property Fecha_Documento As Date
+    Public Property Idpersona As Integer
+    Public Property Tipo_Persona As Integer
+    Public Property Identidad As String
+    Public Property Nombre As String
+    Public Property idSucursal As Integer
+    Public Property Codigo_Moneda As String
+    Public Property Tipo_Cambio As Decimal
+    Public Property Importe_SubTotal As Decimal
+    Public Property Importe_Descuento As Decimal
+    Public Property Importe_IGV As Decimal
+    Public Property Importe_Total As Decimal
+    Public Property Codigo_Estado As String
+    Public Property Glosa As String
+    Public Property Usuario_Creacion As String
+    Public Property Maquina_creacion As String
+    Public Property Detalles As List(Of Documento_Transaccion_BE.DetalleBE)
+
+    ''' <summary>
+    ''' Mensaje de la cola de validacion: la venta por su sucursal, serie, numero y documento.
+    ''' </summary>
+    Public Class VALIDA_DOC_VTA_UPBE
+        Public Property IDORDER As String
+        Public Property IDSUCURSAL As Integer
+        Public Property NUMERO_SERIE As Integer
+        Public Property NUMERO_DOCUMENTO As Integer
+        Public Property CODIGO_DOCUMENTO As String
+    End Class
+
+End Class

@@ -1,0 +1,14 @@
+﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+Partial Class ControlActivosEdit
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart3()
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart4()
+        Me.SuspendLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+End Class

@@ -1,0 +1,123 @@
+﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+Partial Class EStaCuentaCliente
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController()
+        Me.Bar2 = New DevExpress.XtraBars.Bar()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarStaticItem1 = New DevExpress.XtraBars.BarStaticItem()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
+        Me.btnVerDetalle = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.RepositoryItemCheckEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.cmdSalir = New DevExpress.XtraEditors.SimpleButton()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.btnActualizar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.check = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.GridView2 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.deFechaFin = New DevExpress.XtraEditors.DateEdit()
+        Me.deFechaInicio = New DevExpress.XtraEditors.DateEdit()
+        Me.cboClientes = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.cbCaja = New DevExpress.XtraEditors.LookUpEdit()
+        Me.chkPendientes = New DevExpress.XtraEditors.CheckEdit()
+        Me.SuspendLayout()
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar2})
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnSalir, Me.btnExportar, Me.BarStaticItem1, Me.btnVerDetalle, Me.btnActualizar})
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Manager = Me.BarManager1
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Manager = Me.BarManager1
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Manager = Me.BarManager1
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Manager = Me.BarManager1
+        Me.Bar2.BarName = "Bar2"
+        Me.Bar2.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.Bar2.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExportar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnVerDetalle), New DevExpress.XtraBars.LinkPersistInfo(Me.btnActualizar)})
+        Me.Bar2.Text = "Bar2"
+        Me.btnSalir.Caption = "Salir"
+        Me.btnExportar.Caption = "Exportar"
+        Me.BarStaticItem1.Caption = "Static Item1"
+        Me.btnVerDetalle.Caption = "Ver Detalle"
+        Me.btnActualizar.Caption = "Actualizar"
+        Me.GridControl1.MainView = Me.GridView2
+        Me.GridView2.GridControl = Me.GridControl1
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemCheckEdit1, Me.check})
+        Me.GroupControl1.Location = New System.Drawing.Point(12, 40)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl1.Location = New System.Drawing.Point(272, 40)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl1.Text = "Label Control1"
+        Me.LabelControl4.Location = New System.Drawing.Point(532, 40)
+        Me.LabelControl4.Name = "LabelControl4"
+        Me.LabelControl4.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl4.Text = "Label Control4"
+        Me.cmdSalir.Location = New System.Drawing.Point(12, 70)
+        Me.cmdSalir.Name = "cmdSalir"
+        Me.cmdSalir.Size = New System.Drawing.Size(240, 22)
+        Me.cmdSalir.Text = "Salir"
+        Me.LabelControl6.Location = New System.Drawing.Point(272, 70)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl6.Text = "Label Control6"
+        Me.LabelControl5.Location = New System.Drawing.Point(532, 70)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl5.Text = "Label Control5"
+        Me.deFechaFin.Location = New System.Drawing.Point(12, 100)
+        Me.deFechaFin.Name = "deFechaFin"
+        Me.deFechaFin.Size = New System.Drawing.Size(240, 22)
+        Me.deFechaInicio.Location = New System.Drawing.Point(272, 100)
+        Me.deFechaInicio.Name = "deFechaInicio"
+        Me.deFechaInicio.Size = New System.Drawing.Size(240, 22)
+        Me.cboClientes.Location = New System.Drawing.Point(532, 100)
+        Me.cboClientes.Name = "cboClientes"
+        Me.cboClientes.Size = New System.Drawing.Size(240, 22)
+        Me.cbCaja.Location = New System.Drawing.Point(12, 130)
+        Me.cbCaja.Name = "cbCaja"
+        Me.cbCaja.Size = New System.Drawing.Size(240, 22)
+        Me.chkPendientes.Location = New System.Drawing.Point(272, 130)
+        Me.chkPendientes.Name = "chkPendientes"
+        Me.chkPendientes.Size = New System.Drawing.Size(240, 22)
+        Me.chkPendientes.Text = "Pendientes"
+        Me.GridControl1.Location = New System.Drawing.Point(12, 160)
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.Size = New System.Drawing.Size(760, 300)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.LabelControl1)
+        Me.Controls.Add(Me.LabelControl4)
+        Me.Controls.Add(Me.cmdSalir)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.LabelControl6)
+        Me.Controls.Add(Me.LabelControl5)
+        Me.Controls.Add(Me.deFechaFin)
+        Me.Controls.Add(Me.deFechaInicio)
+        Me.Controls.Add(Me.cboClientes)
+        Me.Controls.Add(Me.cbCaja)
+        Me.Controls.Add(Me.chkPendientes)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.ClientSize = New System.Drawing.Size(784, 510)
+        Me.Name = "EStaCuentaCliente"
+        Me.Text = "ESta Cuenta Cliente"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+End Class

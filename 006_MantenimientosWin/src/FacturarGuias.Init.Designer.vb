@@ -1,0 +1,522 @@
+﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+Partial Class FacturarGuias
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.cbFormaPago = New DevExpress.XtraEditors.LookUpEdit()
+        Me.btnCliente = New DevExpress.XtraEditors.SimpleButton()
+        Me.busCliente = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.LabelControl13 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl16 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl15 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl17 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl18 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl19 = New DevExpress.XtraEditors.LabelControl()
+        Me.txtImporteTotal = New DevExpress.XtraEditors.TextEdit()
+        Me.txtImporteDescuento = New DevExpress.XtraEditors.TextEdit()
+        Me.txtImporteImpuesto = New DevExpress.XtraEditors.TextEdit()
+        Me.txtImporteNeto = New DevExpress.XtraEditors.TextEdit()
+        Me.cbEmpresa = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.cboEmpresas = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LabelControl21 = New DevExpress.XtraEditors.LabelControl()
+        Me.txtPorcPercepcion = New DevExpress.XtraEditors.TextEdit()
+        Me.lblPorcPercepcion = New DevExpress.XtraEditors.LabelControl()
+        Me.txtImportePercepcion = New DevExpress.XtraEditors.TextEdit()
+        Me.lblImportePercepcion = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl23 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl24 = New DevExpress.XtraEditors.LabelControl()
+        Me.deFechaFin = New DevExpress.XtraEditors.DateEdit()
+        Me.deFechaInicio = New DevExpress.XtraEditors.DateEdit()
+        Me.cboOferta = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.GridColumn27 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.chkTitulo = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.GridColumn28 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn29 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.cboTitulo = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.gcPrincipal = New DevExpress.XtraGrid.GridControl()
+        Me.gvPrincipal = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridColumn13 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn5 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn4 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn8 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn12 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colCantidad = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn6 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn11 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn7 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.chkOK = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.GridColumn10 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn15 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.check = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.GridColumn2 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn9 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn14 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn16 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.txtImporteInafecto = New DevExpress.XtraEditors.TextEdit()
+        Me.GridColumn17 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.hiloDatos = New System.ComponentModel.BackgroundWorker()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.Bar3 = New DevExpress.XtraBars.Bar()
+        Me.btnNuevo = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController()
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.beProgreso = New DevExpress.XtraBars.BarEditItem()
+        Me.RepositoryItemMarqueeProgressBar1 = New DevExpress.XtraEditors.Repository.RepositoryItemMarqueeProgressBar()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.SplitContainerControl1 = New DevExpress.XtraEditors.SplitContainerControl()
+        Me.SplitContainerControl2 = New DevExpress.XtraEditors.SplitContainerControl()
+        Me.LabelControl10 = New DevExpress.XtraEditors.LabelControl()
+        Me.busCliente2 = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.LabelControl14 = New DevExpress.XtraEditors.LabelControl()
+        Me.btnBuscar = New DevExpress.XtraEditors.SimpleButton()
+        Me.gcDetalle = New DevExpress.XtraGrid.GridControl()
+        Me.gvDetalle = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn3 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colCodigo = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn19 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn20 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn22 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn23 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.cboMarcas = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
+        Me.txtNumero_documento = New DevExpress.XtraEditors.TextEdit()
+        Me.cboSeries = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LabelControl11 = New DevExpress.XtraEditors.LabelControl()
+        Me.lblSerie = New DevExpress.XtraEditors.LabelControl()
+        Me.rgDocumentoAlmacen = New DevExpress.XtraEditors.RadioGroup()
+        Me.LabelControl9 = New DevExpress.XtraEditors.LabelControl()
+        Me.chIncluyeIGV = New DevExpress.XtraEditors.CheckEdit()
+        Me.chAfectaInventario = New DevExpress.XtraEditors.CheckEdit()
+        Me.txtObs = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.cbMovimiento = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LabelControl12 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl20 = New DevExpress.XtraEditors.LabelControl()
+        Me.cboMotivo = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.busAlmacen = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
+        Me.cboVendedor = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
+        Me.txtNumero = New DevExpress.XtraEditors.TextEdit()
+        Me.txtTipoCambio = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.cbSerie = New DevExpress.XtraEditors.LookUpEdit()
+        Me.lblAlmacen = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.deFechaEmision = New DevExpress.XtraEditors.DateEdit()
+        Me.busDocumento = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.LabelControl8 = New DevExpress.XtraEditors.LabelControl()
+        Me.cbMoneda = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LabelControl22 = New DevExpress.XtraEditors.LabelControl()
+        Me.deFechaVencimiento = New DevExpress.XtraEditors.DateEdit()
+        Me.SuspendLayout()
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar3})
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnNuevo, Me.btnExportar, Me.btnSalir, Me.beProgreso})
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Manager = Me.BarManager1
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Manager = Me.BarManager1
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Manager = Me.BarManager1
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Manager = Me.BarManager1
+        Me.Bar3.BarName = "Bar3"
+        Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnNuevo), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExportar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir), New DevExpress.XtraBars.LinkPersistInfo(Me.beProgreso)})
+        Me.Bar3.Text = "Bar3"
+        Me.btnNuevo.Caption = "Nuevo"
+        Me.btnExportar.Caption = "Exportar"
+        Me.btnSalir.Caption = "Salir"
+        Me.beProgreso.Caption = "be Progreso"
+        Me.gcPrincipal.MainView = Me.gvPrincipal
+        Me.gvPrincipal.GridControl = Me.gcPrincipal
+        Me.gcDetalle.MainView = Me.gvDetalle
+        Me.gvDetalle.GridControl = Me.gcDetalle
+        Me.gcPrincipal.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.cbEmpresa, Me.cboOferta, Me.chkTitulo, Me.cboTitulo, Me.chkOK, Me.check, Me.RepositoryItemMarqueeProgressBar1, Me.cboMarcas})
+        Me.gvPrincipal.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn27, Me.GridColumn28, Me.GridColumn29, Me.GridColumn13, Me.GridColumn5, Me.GridColumn4, Me.GridColumn8, Me.GridColumn12, Me.colCantidad, Me.GridColumn6, Me.GridColumn11, Me.GridColumn7, Me.GridColumn10, Me.GridColumn15, Me.GridColumn2, Me.GridColumn9, Me.GridColumn14, Me.GridColumn16, Me.GridColumn17, Me.GridColumn1, Me.GridColumn3, Me.colCodigo, Me.GridColumn19, Me.GridColumn20, Me.GridColumn22, Me.GridColumn23})
+        Me.GridColumn27.Caption = "Grid Column27"
+        Me.GridColumn27.Visible = True
+        Me.GridColumn27.VisibleIndex = 0
+        Me.GridColumn28.Caption = "Grid Column28"
+        Me.GridColumn28.Visible = True
+        Me.GridColumn28.VisibleIndex = 1
+        Me.GridColumn29.Caption = "Grid Column29"
+        Me.GridColumn29.Visible = True
+        Me.GridColumn29.VisibleIndex = 2
+        Me.GridColumn13.Caption = "Grid Column13"
+        Me.GridColumn13.Visible = True
+        Me.GridColumn13.VisibleIndex = 3
+        Me.GridColumn5.Caption = "Grid Column5"
+        Me.GridColumn5.Visible = True
+        Me.GridColumn5.VisibleIndex = 4
+        Me.GridColumn4.Caption = "Grid Column4"
+        Me.GridColumn4.Visible = True
+        Me.GridColumn4.VisibleIndex = 5
+        Me.GridColumn8.Caption = "Grid Column8"
+        Me.GridColumn8.Visible = True
+        Me.GridColumn8.VisibleIndex = 6
+        Me.GridColumn12.Caption = "Grid Column12"
+        Me.GridColumn12.Visible = True
+        Me.GridColumn12.VisibleIndex = 7
+        Me.colCantidad.Caption = "Cantidad"
+        Me.colCantidad.FieldName = "Cantidad"
+        Me.colCantidad.Visible = True
+        Me.colCantidad.VisibleIndex = 8
+        Me.GridColumn6.Caption = "Grid Column6"
+        Me.GridColumn6.Visible = True
+        Me.GridColumn6.VisibleIndex = 9
+        Me.GridColumn11.Caption = "Grid Column11"
+        Me.GridColumn11.Visible = True
+        Me.GridColumn11.VisibleIndex = 10
+        Me.GridColumn7.Caption = "Grid Column7"
+        Me.GridColumn7.Visible = True
+        Me.GridColumn7.VisibleIndex = 11
+        Me.GridColumn10.Caption = "Grid Column10"
+        Me.GridColumn10.Visible = True
+        Me.GridColumn10.VisibleIndex = 12
+        Me.GridColumn15.Caption = "Grid Column15"
+        Me.GridColumn15.Visible = True
+        Me.GridColumn15.VisibleIndex = 13
+        Me.GridColumn2.Caption = "Grid Column2"
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 14
+        Me.GridColumn9.Caption = "Grid Column9"
+        Me.GridColumn9.Visible = True
+        Me.GridColumn9.VisibleIndex = 15
+        Me.GridColumn14.Caption = "Grid Column14"
+        Me.GridColumn14.Visible = True
+        Me.GridColumn14.VisibleIndex = 16
+        Me.GridColumn16.Caption = "Grid Column16"
+        Me.GridColumn16.Visible = True
+        Me.GridColumn16.VisibleIndex = 17
+        Me.GridColumn17.Caption = "Grid Column17"
+        Me.GridColumn17.Visible = True
+        Me.GridColumn17.VisibleIndex = 18
+        Me.GridColumn1.Caption = "Grid Column1"
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 19
+        Me.GridColumn3.Caption = "Grid Column3"
+        Me.GridColumn3.Visible = True
+        Me.GridColumn3.VisibleIndex = 20
+        Me.colCodigo.Caption = "Codigo"
+        Me.colCodigo.FieldName = "Codigo"
+        Me.colCodigo.Visible = True
+        Me.colCodigo.VisibleIndex = 21
+        Me.GridColumn19.Caption = "Grid Column19"
+        Me.GridColumn19.Visible = True
+        Me.GridColumn19.VisibleIndex = 22
+        Me.GridColumn20.Caption = "Grid Column20"
+        Me.GridColumn20.Visible = True
+        Me.GridColumn20.VisibleIndex = 23
+        Me.GridColumn22.Caption = "Grid Column22"
+        Me.GridColumn22.Visible = True
+        Me.GridColumn22.VisibleIndex = 24
+        Me.GridColumn23.Caption = "Grid Column23"
+        Me.GridColumn23.Visible = True
+        Me.GridColumn23.VisibleIndex = 25
+        Me.btnCliente.Location = New System.Drawing.Point(12, 40)
+        Me.btnCliente.Name = "btnCliente"
+        Me.btnCliente.Size = New System.Drawing.Size(240, 22)
+        Me.btnCliente.Text = "Cliente"
+        Me.busCliente.Location = New System.Drawing.Point(272, 40)
+        Me.busCliente.Name = "busCliente"
+        Me.busCliente.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl13.Location = New System.Drawing.Point(532, 40)
+        Me.LabelControl13.Name = "LabelControl13"
+        Me.LabelControl13.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl13.Text = "Label Control13"
+        Me.LabelControl16.Location = New System.Drawing.Point(12, 70)
+        Me.LabelControl16.Name = "LabelControl16"
+        Me.LabelControl16.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl16.Text = "Label Control16"
+        Me.LabelControl15.Location = New System.Drawing.Point(272, 70)
+        Me.LabelControl15.Name = "LabelControl15"
+        Me.LabelControl15.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl15.Text = "Label Control15"
+        Me.LabelControl17.Location = New System.Drawing.Point(532, 70)
+        Me.LabelControl17.Name = "LabelControl17"
+        Me.LabelControl17.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl17.Text = "Label Control17"
+        Me.LabelControl18.Location = New System.Drawing.Point(12, 100)
+        Me.LabelControl18.Name = "LabelControl18"
+        Me.LabelControl18.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl18.Text = "Label Control18"
+        Me.LabelControl19.Location = New System.Drawing.Point(272, 100)
+        Me.LabelControl19.Name = "LabelControl19"
+        Me.LabelControl19.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl19.Text = "Label Control19"
+        Me.txtImporteTotal.Location = New System.Drawing.Point(532, 100)
+        Me.txtImporteTotal.Name = "txtImporteTotal"
+        Me.txtImporteTotal.Size = New System.Drawing.Size(240, 22)
+        Me.txtImporteDescuento.Location = New System.Drawing.Point(12, 130)
+        Me.txtImporteDescuento.Name = "txtImporteDescuento"
+        Me.txtImporteDescuento.Size = New System.Drawing.Size(240, 22)
+        Me.txtImporteImpuesto.Location = New System.Drawing.Point(272, 130)
+        Me.txtImporteImpuesto.Name = "txtImporteImpuesto"
+        Me.txtImporteImpuesto.Size = New System.Drawing.Size(240, 22)
+        Me.txtImporteNeto.Location = New System.Drawing.Point(532, 130)
+        Me.txtImporteNeto.Name = "txtImporteNeto"
+        Me.txtImporteNeto.Size = New System.Drawing.Size(240, 22)
+        Me.cboEmpresas.Location = New System.Drawing.Point(12, 160)
+        Me.cboEmpresas.Name = "cboEmpresas"
+        Me.cboEmpresas.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl21.Location = New System.Drawing.Point(272, 160)
+        Me.LabelControl21.Name = "LabelControl21"
+        Me.LabelControl21.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl21.Text = "Label Control21"
+        Me.txtPorcPercepcion.Location = New System.Drawing.Point(532, 160)
+        Me.txtPorcPercepcion.Name = "txtPorcPercepcion"
+        Me.txtPorcPercepcion.Size = New System.Drawing.Size(240, 22)
+        Me.lblPorcPercepcion.Location = New System.Drawing.Point(12, 190)
+        Me.lblPorcPercepcion.Name = "lblPorcPercepcion"
+        Me.lblPorcPercepcion.Size = New System.Drawing.Size(240, 22)
+        Me.lblPorcPercepcion.Text = "Porc Percepcion"
+        Me.txtImportePercepcion.Location = New System.Drawing.Point(272, 190)
+        Me.txtImportePercepcion.Name = "txtImportePercepcion"
+        Me.txtImportePercepcion.Size = New System.Drawing.Size(240, 22)
+        Me.lblImportePercepcion.Location = New System.Drawing.Point(532, 190)
+        Me.lblImportePercepcion.Name = "lblImportePercepcion"
+        Me.lblImportePercepcion.Size = New System.Drawing.Size(240, 22)
+        Me.lblImportePercepcion.Text = "Importe Percepcion"
+        Me.LabelControl23.Location = New System.Drawing.Point(12, 220)
+        Me.LabelControl23.Name = "LabelControl23"
+        Me.LabelControl23.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl23.Text = "Label Control23"
+        Me.LabelControl24.Location = New System.Drawing.Point(272, 220)
+        Me.LabelControl24.Name = "LabelControl24"
+        Me.LabelControl24.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl24.Text = "Label Control24"
+        Me.deFechaFin.Location = New System.Drawing.Point(532, 220)
+        Me.deFechaFin.Name = "deFechaFin"
+        Me.deFechaFin.Size = New System.Drawing.Size(240, 22)
+        Me.deFechaInicio.Location = New System.Drawing.Point(12, 250)
+        Me.deFechaInicio.Name = "deFechaInicio"
+        Me.deFechaInicio.Size = New System.Drawing.Size(240, 22)
+        Me.txtImporteInafecto.Location = New System.Drawing.Point(272, 250)
+        Me.txtImporteInafecto.Name = "txtImporteInafecto"
+        Me.txtImporteInafecto.Size = New System.Drawing.Size(240, 22)
+        Me.GroupControl1.Location = New System.Drawing.Point(532, 250)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl10.Location = New System.Drawing.Point(12, 280)
+        Me.LabelControl10.Name = "LabelControl10"
+        Me.LabelControl10.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl10.Text = "Label Control10"
+        Me.busCliente2.Location = New System.Drawing.Point(272, 280)
+        Me.busCliente2.Name = "busCliente2"
+        Me.busCliente2.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl14.Location = New System.Drawing.Point(532, 280)
+        Me.LabelControl14.Name = "LabelControl14"
+        Me.LabelControl14.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl14.Text = "Label Control14"
+        Me.btnBuscar.Location = New System.Drawing.Point(12, 310)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(240, 22)
+        Me.btnBuscar.Text = "Buscar"
+        Me.txtNumero_documento.Location = New System.Drawing.Point(272, 310)
+        Me.txtNumero_documento.Name = "txtNumero_documento"
+        Me.txtNumero_documento.Size = New System.Drawing.Size(240, 22)
+        Me.cboSeries.Location = New System.Drawing.Point(532, 310)
+        Me.cboSeries.Name = "cboSeries"
+        Me.cboSeries.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl11.Location = New System.Drawing.Point(12, 340)
+        Me.LabelControl11.Name = "LabelControl11"
+        Me.LabelControl11.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl11.Text = "Label Control11"
+        Me.lblSerie.Location = New System.Drawing.Point(272, 340)
+        Me.lblSerie.Name = "lblSerie"
+        Me.lblSerie.Size = New System.Drawing.Size(240, 22)
+        Me.lblSerie.Text = "Serie"
+        Me.rgDocumentoAlmacen.Location = New System.Drawing.Point(532, 340)
+        Me.rgDocumentoAlmacen.Name = "rgDocumentoAlmacen"
+        Me.rgDocumentoAlmacen.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl9.Location = New System.Drawing.Point(12, 370)
+        Me.LabelControl9.Name = "LabelControl9"
+        Me.LabelControl9.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl9.Text = "Label Control9"
+        Me.chIncluyeIGV.Location = New System.Drawing.Point(272, 370)
+        Me.chIncluyeIGV.Name = "chIncluyeIGV"
+        Me.chIncluyeIGV.Size = New System.Drawing.Size(240, 22)
+        Me.chIncluyeIGV.Text = "ch Incluye IGV"
+        Me.chAfectaInventario.Location = New System.Drawing.Point(532, 370)
+        Me.chAfectaInventario.Name = "chAfectaInventario"
+        Me.chAfectaInventario.Size = New System.Drawing.Size(240, 22)
+        Me.chAfectaInventario.Text = "ch Afecta Inventario"
+        Me.txtObs.Location = New System.Drawing.Point(12, 400)
+        Me.txtObs.Name = "txtObs"
+        Me.txtObs.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl6.Location = New System.Drawing.Point(272, 400)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl6.Text = "Label Control6"
+        Me.cbMovimiento.Location = New System.Drawing.Point(532, 400)
+        Me.cbMovimiento.Name = "cbMovimiento"
+        Me.cbMovimiento.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl12.Location = New System.Drawing.Point(12, 430)
+        Me.LabelControl12.Name = "LabelControl12"
+        Me.LabelControl12.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl12.Text = "Label Control12"
+        Me.LabelControl5.Location = New System.Drawing.Point(272, 430)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl5.Text = "Label Control5"
+        Me.LabelControl20.Location = New System.Drawing.Point(532, 430)
+        Me.LabelControl20.Name = "LabelControl20"
+        Me.LabelControl20.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl20.Text = "Label Control20"
+        Me.cboMotivo.Location = New System.Drawing.Point(12, 460)
+        Me.cboMotivo.Name = "cboMotivo"
+        Me.cboMotivo.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl3.Location = New System.Drawing.Point(272, 460)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl3.Text = "Label Control3"
+        Me.busAlmacen.Location = New System.Drawing.Point(532, 460)
+        Me.busAlmacen.Name = "busAlmacen"
+        Me.busAlmacen.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl7.Location = New System.Drawing.Point(12, 490)
+        Me.LabelControl7.Name = "LabelControl7"
+        Me.LabelControl7.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl7.Text = "Label Control7"
+        Me.cboVendedor.Location = New System.Drawing.Point(272, 490)
+        Me.cboVendedor.Name = "cboVendedor"
+        Me.cboVendedor.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl4.Location = New System.Drawing.Point(532, 490)
+        Me.LabelControl4.Name = "LabelControl4"
+        Me.LabelControl4.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl4.Text = "Label Control4"
+        Me.txtNumero.Location = New System.Drawing.Point(12, 520)
+        Me.txtNumero.Name = "txtNumero"
+        Me.txtNumero.Size = New System.Drawing.Size(240, 22)
+        Me.txtTipoCambio.Location = New System.Drawing.Point(272, 520)
+        Me.txtTipoCambio.Name = "txtTipoCambio"
+        Me.txtTipoCambio.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl1.Location = New System.Drawing.Point(532, 520)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl1.Text = "Label Control1"
+        Me.cbSerie.Location = New System.Drawing.Point(12, 550)
+        Me.cbSerie.Name = "cbSerie"
+        Me.cbSerie.Size = New System.Drawing.Size(240, 22)
+        Me.lblAlmacen.Location = New System.Drawing.Point(272, 550)
+        Me.lblAlmacen.Name = "lblAlmacen"
+        Me.lblAlmacen.Size = New System.Drawing.Size(240, 22)
+        Me.lblAlmacen.Text = "Almacen"
+        Me.LabelControl2.Location = New System.Drawing.Point(532, 550)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl2.Text = "Label Control2"
+        Me.busDocumento.Location = New System.Drawing.Point(12, 580)
+        Me.busDocumento.Name = "busDocumento"
+        Me.busDocumento.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl8.Location = New System.Drawing.Point(272, 580)
+        Me.LabelControl8.Name = "LabelControl8"
+        Me.LabelControl8.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl8.Text = "Label Control8"
+        Me.cbMoneda.Location = New System.Drawing.Point(532, 580)
+        Me.cbMoneda.Name = "cbMoneda"
+        Me.cbMoneda.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl22.Location = New System.Drawing.Point(12, 610)
+        Me.LabelControl22.Name = "LabelControl22"
+        Me.LabelControl22.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl22.Text = "Label Control22"
+        Me.deFechaVencimiento.Location = New System.Drawing.Point(272, 610)
+        Me.deFechaVencimiento.Name = "deFechaVencimiento"
+        Me.deFechaVencimiento.Size = New System.Drawing.Size(240, 22)
+        Me.gcPrincipal.Location = New System.Drawing.Point(12, 640)
+        Me.gcPrincipal.Name = "gcPrincipal"
+        Me.gcPrincipal.Size = New System.Drawing.Size(760, 300)
+        Me.SplitContainerControl1.Location = New System.Drawing.Point(12, 950)
+        Me.SplitContainerControl1.Name = "SplitContainerControl1"
+        Me.SplitContainerControl1.Size = New System.Drawing.Size(760, 300)
+        Me.SplitContainerControl2.Location = New System.Drawing.Point(12, 1260)
+        Me.SplitContainerControl2.Name = "SplitContainerControl2"
+        Me.SplitContainerControl2.Size = New System.Drawing.Size(760, 300)
+        Me.gcDetalle.Location = New System.Drawing.Point(12, 1570)
+        Me.gcDetalle.Name = "gcDetalle"
+        Me.gcDetalle.Size = New System.Drawing.Size(760, 300)
+        Me.Controls.Add(Me.btnCliente)
+        Me.Controls.Add(Me.busCliente)
+        Me.Controls.Add(Me.LabelControl13)
+        Me.Controls.Add(Me.LabelControl16)
+        Me.Controls.Add(Me.LabelControl15)
+        Me.Controls.Add(Me.LabelControl17)
+        Me.Controls.Add(Me.LabelControl18)
+        Me.Controls.Add(Me.LabelControl19)
+        Me.Controls.Add(Me.txtImporteTotal)
+        Me.Controls.Add(Me.txtImporteDescuento)
+        Me.Controls.Add(Me.txtImporteImpuesto)
+        Me.Controls.Add(Me.txtImporteNeto)
+        Me.Controls.Add(Me.cboEmpresas)
+        Me.Controls.Add(Me.LabelControl21)
+        Me.Controls.Add(Me.txtPorcPercepcion)
+        Me.Controls.Add(Me.lblPorcPercepcion)
+        Me.Controls.Add(Me.txtImportePercepcion)
+        Me.Controls.Add(Me.lblImportePercepcion)
+        Me.Controls.Add(Me.LabelControl23)
+        Me.Controls.Add(Me.LabelControl24)
+        Me.Controls.Add(Me.deFechaFin)
+        Me.Controls.Add(Me.deFechaInicio)
+        Me.Controls.Add(Me.gcPrincipal)
+        Me.Controls.Add(Me.txtImporteInafecto)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.SplitContainerControl1)
+        Me.Controls.Add(Me.SplitContainerControl2)
+        Me.Controls.Add(Me.LabelControl10)
+        Me.Controls.Add(Me.busCliente2)
+        Me.Controls.Add(Me.LabelControl14)
+        Me.Controls.Add(Me.btnBuscar)
+        Me.Controls.Add(Me.gcDetalle)
+        Me.Controls.Add(Me.txtNumero_documento)
+        Me.Controls.Add(Me.cboSeries)
+        Me.Controls.Add(Me.LabelControl11)
+        Me.Controls.Add(Me.lblSerie)
+        Me.Controls.Add(Me.rgDocumentoAlmacen)
+        Me.Controls.Add(Me.LabelControl9)
+        Me.Controls.Add(Me.chIncluyeIGV)
+        Me.Controls.Add(Me.chAfectaInventario)
+        Me.Controls.Add(Me.txtObs)
+        Me.Controls.Add(Me.LabelControl6)
+        Me.Controls.Add(Me.cbMovimiento)
+        Me.Controls.Add(Me.LabelControl12)
+        Me.Controls.Add(Me.LabelControl5)
+        Me.Controls.Add(Me.LabelControl20)
+        Me.Controls.Add(Me.cboMotivo)
+        Me.Controls.Add(Me.LabelControl3)
+        Me.Controls.Add(Me.busAlmacen)
+        Me.Controls.Add(Me.LabelControl7)
+        Me.Controls.Add(Me.cboVendedor)
+        Me.Controls.Add(Me.LabelControl4)
+        Me.Controls.Add(Me.txtNumero)
+        Me.Controls.Add(Me.txtTipoCambio)
+        Me.Controls.Add(Me.LabelControl1)
+        Me.Controls.Add(Me.cbSerie)
+        Me.Controls.Add(Me.lblAlmacen)
+        Me.Controls.Add(Me.LabelControl2)
+        Me.Controls.Add(Me.busDocumento)
+        Me.Controls.Add(Me.LabelControl8)
+        Me.Controls.Add(Me.cbMoneda)
+        Me.Controls.Add(Me.LabelControl22)
+        Me.Controls.Add(Me.deFechaVencimiento)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.ClientSize = New System.Drawing.Size(784, 1920)
+        Me.Name = "FacturarGuias"
+        Me.Text = "Facturar Guias"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+End Class

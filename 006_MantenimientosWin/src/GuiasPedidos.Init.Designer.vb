@@ -1,0 +1,482 @@
+﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+Partial Class GuiasPedidos
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.hiloDatos = New System.ComponentModel.BackgroundWorker()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.Bar3 = New DevExpress.XtraBars.Bar()
+        Me.btnGenerar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController()
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.beProgreso = New DevExpress.XtraBars.BarEditItem()
+        Me.RepositoryItemMarqueeProgressBar1 = New DevExpress.XtraEditors.Repository.RepositoryItemMarqueeProgressBar()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
+        Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
+        Me.lblProgreso = New DevExpress.XtraEditors.LabelControl()
+        Me.SplitContainerControl1 = New DevExpress.XtraEditors.SplitContainerControl()
+        Me.busCliente2 = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.LabelControl14 = New DevExpress.XtraEditors.LabelControl()
+        Me.btnBuscar = New DevExpress.XtraEditors.SimpleButton()
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
+        Me.LabelControl16 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl15 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl17 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl18 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl19 = New DevExpress.XtraEditors.LabelControl()
+        Me.txtImporteTotal = New DevExpress.XtraEditors.TextEdit()
+        Me.txtImporteDescuento = New DevExpress.XtraEditors.TextEdit()
+        Me.txtImporteImpuesto = New DevExpress.XtraEditors.TextEdit()
+        Me.txtImporteNeto = New DevExpress.XtraEditors.TextEdit()
+        Me.lblAlmacenDestino = New DevExpress.XtraEditors.LabelControl()
+        Me.SplitContainerControl2 = New DevExpress.XtraEditors.SplitContainerControl()
+        Me.gcPrincipal = New DevExpress.XtraGrid.GridControl()
+        Me.gvPrincipal = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridColumn4 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn24 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.chkOK = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
+        Me.GridColumn5 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn6 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn7 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn8 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn9 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn10 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn11 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn12 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn13 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn15 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn16 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colOrdenCliente = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colLocal = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn17 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn18 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.LabelControl10 = New DevExpress.XtraEditors.LabelControl()
+        Me.gcDetalle = New DevExpress.XtraGrid.GridControl()
+        Me.gvDetalle = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.GridColumn2 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn3 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colCodigo = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn14 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn19 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn20 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn21 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn22 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn23 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn25 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.cbEmpresa = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.cboMarcas = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.cboEstablecimientos = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.lblEstablecimientos = New DevExpress.XtraEditors.LabelControl()
+        Me.cboAlmacenDestino = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.rgImpresion = New DevExpress.XtraEditors.RadioGroup()
+        Me.LabelControl8 = New DevExpress.XtraEditors.LabelControl()
+        Me.deFechaTraslado = New DevExpress.XtraEditors.DateEdit()
+        Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
+        Me.deFechaEmision = New DevExpress.XtraEditors.DateEdit()
+        Me.cboSucursal = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.lblSucursal = New DevExpress.XtraEditors.LabelControl()
+        Me.txtObs = New DevExpress.XtraEditors.MemoEdit()
+        Me.cbAlmacen = New DevExpress.XtraEditors.LookUpEdit()
+        Me.lblDireccionEntrega = New DevExpress.XtraEditors.LabelControl()
+        Me.txtDireccionEntrega = New DevExpress.XtraEditors.TextEdit()
+        Me.txtNumero_documento = New DevExpress.XtraEditors.TextEdit()
+        Me.cboSeries = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.lblTransportista = New DevExpress.XtraEditors.LabelControl()
+        Me.lblSerie = New DevExpress.XtraEditors.LabelControl()
+        Me.busTransportista = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.rgTPersona = New DevExpress.XtraEditors.RadioGroup()
+        Me.busAuxiliar = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.lblRazonSocial = New DevExpress.XtraEditors.LabelControl()
+        Me.busMovimiento = New Mantenimientos.Win.UC_Buscador_Nuevo()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.txtObsxxx = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl9 = New DevExpress.XtraEditors.LabelControl()
+        Me.cboEmpresas = New DevExpress.XtraEditors.LookUpEdit()
+        Me.LabelControl21 = New DevExpress.XtraEditors.LabelControl()
+        Me.txtTipoCambio = New DevExpress.XtraEditors.TextEdit()
+        Me.LabelControl11 = New DevExpress.XtraEditors.LabelControl()
+        Me.SuspendLayout()
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar3})
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnGenerar, Me.btnExportar, Me.btnSalir, Me.beProgreso})
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Manager = Me.BarManager1
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Manager = Me.BarManager1
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Manager = Me.BarManager1
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Manager = Me.BarManager1
+        Me.Bar3.BarName = "Bar3"
+        Me.Bar3.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.Bar3.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnGenerar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExportar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir), New DevExpress.XtraBars.LinkPersistInfo(Me.beProgreso)})
+        Me.Bar3.Text = "Bar3"
+        Me.btnGenerar.Caption = "Generar"
+        Me.btnExportar.Caption = "Exportar"
+        Me.btnSalir.Caption = "Salir"
+        Me.beProgreso.Caption = "be Progreso"
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.gcPrincipal.MainView = Me.gvPrincipal
+        Me.gvPrincipal.GridControl = Me.gcPrincipal
+        Me.gcDetalle.MainView = Me.gvDetalle
+        Me.gvDetalle.GridControl = Me.gcDetalle
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemMarqueeProgressBar1, Me.chkOK, Me.cbEmpresa, Me.cboMarcas})
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn4, Me.GridColumn24, Me.GridColumn5, Me.GridColumn6, Me.GridColumn7, Me.GridColumn8, Me.GridColumn9, Me.GridColumn10, Me.GridColumn11, Me.GridColumn12, Me.GridColumn13, Me.GridColumn15, Me.GridColumn16, Me.colOrdenCliente, Me.colLocal, Me.GridColumn17, Me.GridColumn18, Me.GridColumn2, Me.GridColumn1, Me.GridColumn3, Me.colCodigo, Me.GridColumn14, Me.GridColumn19, Me.GridColumn20, Me.GridColumn21, Me.GridColumn22, Me.GridColumn23, Me.GridColumn25})
+        Me.GridColumn4.Caption = "Grid Column4"
+        Me.GridColumn4.Visible = True
+        Me.GridColumn4.VisibleIndex = 0
+        Me.GridColumn24.Caption = "Grid Column24"
+        Me.GridColumn24.Visible = True
+        Me.GridColumn24.VisibleIndex = 1
+        Me.GridColumn5.Caption = "Grid Column5"
+        Me.GridColumn5.Visible = True
+        Me.GridColumn5.VisibleIndex = 2
+        Me.GridColumn6.Caption = "Grid Column6"
+        Me.GridColumn6.Visible = True
+        Me.GridColumn6.VisibleIndex = 3
+        Me.GridColumn7.Caption = "Grid Column7"
+        Me.GridColumn7.Visible = True
+        Me.GridColumn7.VisibleIndex = 4
+        Me.GridColumn8.Caption = "Grid Column8"
+        Me.GridColumn8.Visible = True
+        Me.GridColumn8.VisibleIndex = 5
+        Me.GridColumn9.Caption = "Grid Column9"
+        Me.GridColumn9.Visible = True
+        Me.GridColumn9.VisibleIndex = 6
+        Me.GridColumn10.Caption = "Grid Column10"
+        Me.GridColumn10.Visible = True
+        Me.GridColumn10.VisibleIndex = 7
+        Me.GridColumn11.Caption = "Grid Column11"
+        Me.GridColumn11.Visible = True
+        Me.GridColumn11.VisibleIndex = 8
+        Me.GridColumn12.Caption = "Grid Column12"
+        Me.GridColumn12.Visible = True
+        Me.GridColumn12.VisibleIndex = 9
+        Me.GridColumn13.Caption = "Grid Column13"
+        Me.GridColumn13.Visible = True
+        Me.GridColumn13.VisibleIndex = 10
+        Me.GridColumn15.Caption = "Grid Column15"
+        Me.GridColumn15.Visible = True
+        Me.GridColumn15.VisibleIndex = 11
+        Me.GridColumn16.Caption = "Grid Column16"
+        Me.GridColumn16.Visible = True
+        Me.GridColumn16.VisibleIndex = 12
+        Me.colOrdenCliente.Caption = "Orden Cliente"
+        Me.colOrdenCliente.FieldName = "OrdenCliente"
+        Me.colOrdenCliente.Visible = True
+        Me.colOrdenCliente.VisibleIndex = 13
+        Me.colLocal.Caption = "Local"
+        Me.colLocal.FieldName = "Local"
+        Me.colLocal.Visible = True
+        Me.colLocal.VisibleIndex = 14
+        Me.GridColumn17.Caption = "Grid Column17"
+        Me.GridColumn17.Visible = True
+        Me.GridColumn17.VisibleIndex = 15
+        Me.GridColumn18.Caption = "Grid Column18"
+        Me.GridColumn18.Visible = True
+        Me.GridColumn18.VisibleIndex = 16
+        Me.GridColumn2.Caption = "Grid Column2"
+        Me.GridColumn2.Visible = True
+        Me.GridColumn2.VisibleIndex = 17
+        Me.GridColumn1.Caption = "Grid Column1"
+        Me.GridColumn1.Visible = True
+        Me.GridColumn1.VisibleIndex = 18
+        Me.GridColumn3.Caption = "Grid Column3"
+        Me.GridColumn3.Visible = True
+        Me.GridColumn3.VisibleIndex = 19
+        Me.colCodigo.Caption = "Codigo"
+        Me.colCodigo.FieldName = "Codigo"
+        Me.colCodigo.Visible = True
+        Me.colCodigo.VisibleIndex = 20
+        Me.GridColumn14.Caption = "Grid Column14"
+        Me.GridColumn14.Visible = True
+        Me.GridColumn14.VisibleIndex = 21
+        Me.GridColumn19.Caption = "Grid Column19"
+        Me.GridColumn19.Visible = True
+        Me.GridColumn19.VisibleIndex = 22
+        Me.GridColumn20.Caption = "Grid Column20"
+        Me.GridColumn20.Visible = True
+        Me.GridColumn20.VisibleIndex = 23
+        Me.GridColumn21.Caption = "Grid Column21"
+        Me.GridColumn21.Visible = True
+        Me.GridColumn21.VisibleIndex = 24
+        Me.GridColumn22.Caption = "Grid Column22"
+        Me.GridColumn22.Visible = True
+        Me.GridColumn22.VisibleIndex = 25
+        Me.GridColumn23.Caption = "Grid Column23"
+        Me.GridColumn23.Visible = True
+        Me.GridColumn23.VisibleIndex = 26
+        Me.GridColumn25.Caption = "Grid Column25"
+        Me.GridColumn25.Visible = True
+        Me.GridColumn25.VisibleIndex = 27
+        Me.GroupControl1.Location = New System.Drawing.Point(12, 40)
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Size = New System.Drawing.Size(240, 22)
+        Me.lblProgreso.Location = New System.Drawing.Point(272, 40)
+        Me.lblProgreso.Name = "lblProgreso"
+        Me.lblProgreso.Size = New System.Drawing.Size(240, 22)
+        Me.lblProgreso.Text = "Progreso"
+        Me.busCliente2.Location = New System.Drawing.Point(532, 40)
+        Me.busCliente2.Name = "busCliente2"
+        Me.busCliente2.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl14.Location = New System.Drawing.Point(12, 70)
+        Me.LabelControl14.Name = "LabelControl14"
+        Me.LabelControl14.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl14.Text = "Label Control14"
+        Me.btnBuscar.Location = New System.Drawing.Point(272, 70)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(240, 22)
+        Me.btnBuscar.Text = "Buscar"
+        Me.LabelControl16.Location = New System.Drawing.Point(532, 70)
+        Me.LabelControl16.Name = "LabelControl16"
+        Me.LabelControl16.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl16.Text = "Label Control16"
+        Me.LabelControl15.Location = New System.Drawing.Point(12, 100)
+        Me.LabelControl15.Name = "LabelControl15"
+        Me.LabelControl15.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl15.Text = "Label Control15"
+        Me.LabelControl17.Location = New System.Drawing.Point(272, 100)
+        Me.LabelControl17.Name = "LabelControl17"
+        Me.LabelControl17.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl17.Text = "Label Control17"
+        Me.LabelControl18.Location = New System.Drawing.Point(532, 100)
+        Me.LabelControl18.Name = "LabelControl18"
+        Me.LabelControl18.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl18.Text = "Label Control18"
+        Me.LabelControl19.Location = New System.Drawing.Point(12, 130)
+        Me.LabelControl19.Name = "LabelControl19"
+        Me.LabelControl19.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl19.Text = "Label Control19"
+        Me.txtImporteTotal.Location = New System.Drawing.Point(272, 130)
+        Me.txtImporteTotal.Name = "txtImporteTotal"
+        Me.txtImporteTotal.Size = New System.Drawing.Size(240, 22)
+        Me.txtImporteDescuento.Location = New System.Drawing.Point(532, 130)
+        Me.txtImporteDescuento.Name = "txtImporteDescuento"
+        Me.txtImporteDescuento.Size = New System.Drawing.Size(240, 22)
+        Me.txtImporteImpuesto.Location = New System.Drawing.Point(12, 160)
+        Me.txtImporteImpuesto.Name = "txtImporteImpuesto"
+        Me.txtImporteImpuesto.Size = New System.Drawing.Size(240, 22)
+        Me.txtImporteNeto.Location = New System.Drawing.Point(272, 160)
+        Me.txtImporteNeto.Name = "txtImporteNeto"
+        Me.txtImporteNeto.Size = New System.Drawing.Size(240, 22)
+        Me.lblAlmacenDestino.Location = New System.Drawing.Point(532, 160)
+        Me.lblAlmacenDestino.Name = "lblAlmacenDestino"
+        Me.lblAlmacenDestino.Size = New System.Drawing.Size(240, 22)
+        Me.lblAlmacenDestino.Text = "Almacen Destino"
+        Me.LabelControl10.Location = New System.Drawing.Point(12, 190)
+        Me.LabelControl10.Name = "LabelControl10"
+        Me.LabelControl10.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl10.Text = "Label Control10"
+        Me.cboEstablecimientos.Location = New System.Drawing.Point(272, 190)
+        Me.cboEstablecimientos.Name = "cboEstablecimientos"
+        Me.cboEstablecimientos.Size = New System.Drawing.Size(240, 22)
+        Me.lblEstablecimientos.Location = New System.Drawing.Point(532, 190)
+        Me.lblEstablecimientos.Name = "lblEstablecimientos"
+        Me.lblEstablecimientos.Size = New System.Drawing.Size(240, 22)
+        Me.lblEstablecimientos.Text = "Establecimientos"
+        Me.cboAlmacenDestino.Location = New System.Drawing.Point(12, 220)
+        Me.cboAlmacenDestino.Name = "cboAlmacenDestino"
+        Me.cboAlmacenDestino.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl1.Location = New System.Drawing.Point(272, 220)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl1.Text = "Label Control1"
+        Me.LabelControl2.Location = New System.Drawing.Point(532, 220)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl2.Text = "Label Control2"
+        Me.rgImpresion.Location = New System.Drawing.Point(12, 250)
+        Me.rgImpresion.Name = "rgImpresion"
+        Me.rgImpresion.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl8.Location = New System.Drawing.Point(272, 250)
+        Me.LabelControl8.Name = "LabelControl8"
+        Me.LabelControl8.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl8.Text = "Label Control8"
+        Me.deFechaTraslado.Location = New System.Drawing.Point(532, 250)
+        Me.deFechaTraslado.Name = "deFechaTraslado"
+        Me.deFechaTraslado.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl7.Location = New System.Drawing.Point(12, 280)
+        Me.LabelControl7.Name = "LabelControl7"
+        Me.LabelControl7.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl7.Text = "Label Control7"
+        Me.deFechaEmision.Location = New System.Drawing.Point(272, 280)
+        Me.deFechaEmision.Name = "deFechaEmision"
+        Me.deFechaEmision.Size = New System.Drawing.Size(240, 22)
+        Me.cboSucursal.Location = New System.Drawing.Point(532, 280)
+        Me.cboSucursal.Name = "cboSucursal"
+        Me.cboSucursal.Size = New System.Drawing.Size(240, 22)
+        Me.lblSucursal.Location = New System.Drawing.Point(12, 310)
+        Me.lblSucursal.Name = "lblSucursal"
+        Me.lblSucursal.Size = New System.Drawing.Size(240, 22)
+        Me.lblSucursal.Text = "Sucursal"
+        Me.txtObs.Location = New System.Drawing.Point(272, 310)
+        Me.txtObs.Name = "txtObs"
+        Me.txtObs.Size = New System.Drawing.Size(240, 22)
+        Me.cbAlmacen.Location = New System.Drawing.Point(532, 310)
+        Me.cbAlmacen.Name = "cbAlmacen"
+        Me.cbAlmacen.Size = New System.Drawing.Size(240, 22)
+        Me.lblDireccionEntrega.Location = New System.Drawing.Point(12, 340)
+        Me.lblDireccionEntrega.Name = "lblDireccionEntrega"
+        Me.lblDireccionEntrega.Size = New System.Drawing.Size(240, 22)
+        Me.lblDireccionEntrega.Text = "Direccion Entrega"
+        Me.txtDireccionEntrega.Location = New System.Drawing.Point(272, 340)
+        Me.txtDireccionEntrega.Name = "txtDireccionEntrega"
+        Me.txtDireccionEntrega.Size = New System.Drawing.Size(240, 22)
+        Me.txtNumero_documento.Location = New System.Drawing.Point(532, 340)
+        Me.txtNumero_documento.Name = "txtNumero_documento"
+        Me.txtNumero_documento.Size = New System.Drawing.Size(240, 22)
+        Me.cboSeries.Location = New System.Drawing.Point(12, 370)
+        Me.cboSeries.Name = "cboSeries"
+        Me.cboSeries.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl6.Location = New System.Drawing.Point(272, 370)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl6.Text = "Label Control6"
+        Me.lblTransportista.Location = New System.Drawing.Point(532, 370)
+        Me.lblTransportista.Name = "lblTransportista"
+        Me.lblTransportista.Size = New System.Drawing.Size(240, 22)
+        Me.lblTransportista.Text = "Transportista"
+        Me.lblSerie.Location = New System.Drawing.Point(12, 400)
+        Me.lblSerie.Name = "lblSerie"
+        Me.lblSerie.Size = New System.Drawing.Size(240, 22)
+        Me.lblSerie.Text = "Serie"
+        Me.busTransportista.Location = New System.Drawing.Point(272, 400)
+        Me.busTransportista.Name = "busTransportista"
+        Me.busTransportista.Size = New System.Drawing.Size(240, 22)
+        Me.rgTPersona.Location = New System.Drawing.Point(532, 400)
+        Me.rgTPersona.Name = "rgTPersona"
+        Me.rgTPersona.Size = New System.Drawing.Size(240, 22)
+        Me.busAuxiliar.Location = New System.Drawing.Point(12, 430)
+        Me.busAuxiliar.Name = "busAuxiliar"
+        Me.busAuxiliar.Size = New System.Drawing.Size(240, 22)
+        Me.lblRazonSocial.Location = New System.Drawing.Point(272, 430)
+        Me.lblRazonSocial.Name = "lblRazonSocial"
+        Me.lblRazonSocial.Size = New System.Drawing.Size(240, 22)
+        Me.lblRazonSocial.Text = "Razon Social"
+        Me.busMovimiento.Location = New System.Drawing.Point(532, 430)
+        Me.busMovimiento.Name = "busMovimiento"
+        Me.busMovimiento.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl3.Location = New System.Drawing.Point(12, 460)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl3.Text = "Label Control3"
+        Me.LabelControl5.Location = New System.Drawing.Point(272, 460)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl5.Text = "Label Control5"
+        Me.txtObsxxx.Location = New System.Drawing.Point(532, 460)
+        Me.txtObsxxx.Name = "txtObsxxx"
+        Me.txtObsxxx.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl9.Location = New System.Drawing.Point(12, 490)
+        Me.LabelControl9.Name = "LabelControl9"
+        Me.LabelControl9.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl9.Text = "Label Control9"
+        Me.cboEmpresas.Location = New System.Drawing.Point(272, 490)
+        Me.cboEmpresas.Name = "cboEmpresas"
+        Me.cboEmpresas.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl21.Location = New System.Drawing.Point(532, 490)
+        Me.LabelControl21.Name = "LabelControl21"
+        Me.LabelControl21.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl21.Text = "Label Control21"
+        Me.txtTipoCambio.Location = New System.Drawing.Point(12, 520)
+        Me.txtTipoCambio.Name = "txtTipoCambio"
+        Me.txtTipoCambio.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl11.Location = New System.Drawing.Point(272, 520)
+        Me.LabelControl11.Name = "LabelControl11"
+        Me.LabelControl11.Size = New System.Drawing.Size(240, 22)
+        Me.LabelControl11.Text = "Label Control11"
+        Me.GridControl1.Location = New System.Drawing.Point(12, 550)
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.Size = New System.Drawing.Size(760, 300)
+        Me.SplitContainerControl1.Location = New System.Drawing.Point(12, 860)
+        Me.SplitContainerControl1.Name = "SplitContainerControl1"
+        Me.SplitContainerControl1.Size = New System.Drawing.Size(760, 300)
+        Me.SplitContainerControl2.Location = New System.Drawing.Point(12, 1170)
+        Me.SplitContainerControl2.Name = "SplitContainerControl2"
+        Me.SplitContainerControl2.Size = New System.Drawing.Size(760, 300)
+        Me.gcPrincipal.Location = New System.Drawing.Point(12, 1480)
+        Me.gcPrincipal.Name = "gcPrincipal"
+        Me.gcPrincipal.Size = New System.Drawing.Size(760, 300)
+        Me.gcDetalle.Location = New System.Drawing.Point(12, 1790)
+        Me.gcDetalle.Name = "gcDetalle"
+        Me.gcDetalle.Size = New System.Drawing.Size(760, 300)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.lblProgreso)
+        Me.Controls.Add(Me.SplitContainerControl1)
+        Me.Controls.Add(Me.busCliente2)
+        Me.Controls.Add(Me.LabelControl14)
+        Me.Controls.Add(Me.btnBuscar)
+        Me.Controls.Add(Me.LabelControl16)
+        Me.Controls.Add(Me.LabelControl15)
+        Me.Controls.Add(Me.LabelControl17)
+        Me.Controls.Add(Me.LabelControl18)
+        Me.Controls.Add(Me.LabelControl19)
+        Me.Controls.Add(Me.txtImporteTotal)
+        Me.Controls.Add(Me.txtImporteDescuento)
+        Me.Controls.Add(Me.txtImporteImpuesto)
+        Me.Controls.Add(Me.txtImporteNeto)
+        Me.Controls.Add(Me.lblAlmacenDestino)
+        Me.Controls.Add(Me.SplitContainerControl2)
+        Me.Controls.Add(Me.gcPrincipal)
+        Me.Controls.Add(Me.LabelControl10)
+        Me.Controls.Add(Me.gcDetalle)
+        Me.Controls.Add(Me.cboEstablecimientos)
+        Me.Controls.Add(Me.lblEstablecimientos)
+        Me.Controls.Add(Me.cboAlmacenDestino)
+        Me.Controls.Add(Me.LabelControl1)
+        Me.Controls.Add(Me.LabelControl2)
+        Me.Controls.Add(Me.rgImpresion)
+        Me.Controls.Add(Me.LabelControl8)
+        Me.Controls.Add(Me.deFechaTraslado)
+        Me.Controls.Add(Me.LabelControl7)
+        Me.Controls.Add(Me.deFechaEmision)
+        Me.Controls.Add(Me.cboSucursal)
+        Me.Controls.Add(Me.lblSucursal)
+        Me.Controls.Add(Me.txtObs)
+        Me.Controls.Add(Me.cbAlmacen)
+        Me.Controls.Add(Me.lblDireccionEntrega)
+        Me.Controls.Add(Me.txtDireccionEntrega)
+        Me.Controls.Add(Me.txtNumero_documento)
+        Me.Controls.Add(Me.cboSeries)
+        Me.Controls.Add(Me.LabelControl6)
+        Me.Controls.Add(Me.lblTransportista)
+        Me.Controls.Add(Me.lblSerie)
+        Me.Controls.Add(Me.busTransportista)
+        Me.Controls.Add(Me.rgTPersona)
+        Me.Controls.Add(Me.busAuxiliar)
+        Me.Controls.Add(Me.lblRazonSocial)
+        Me.Controls.Add(Me.busMovimiento)
+        Me.Controls.Add(Me.LabelControl3)
+        Me.Controls.Add(Me.LabelControl5)
+        Me.Controls.Add(Me.txtObsxxx)
+        Me.Controls.Add(Me.LabelControl9)
+        Me.Controls.Add(Me.cboEmpresas)
+        Me.Controls.Add(Me.LabelControl21)
+        Me.Controls.Add(Me.txtTipoCambio)
+        Me.Controls.Add(Me.LabelControl11)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.ClientSize = New System.Drawing.Size(784, 2140)
+        Me.Name = "GuiasPedidos"
+        Me.Text = "Guias Pedidos"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+End Class

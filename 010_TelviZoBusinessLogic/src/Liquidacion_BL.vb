@@ -1,0 +1,67 @@
+Imports System.Collections.Generic
+
+''' <summary>Settlements (liquidacion): a person's expenses and incomes settled against the money given (lines
+''' liquidacion_detalle), tied to the voucher that records it.</summary>
+Public Class Liquidacion_BL
+
+    Public Shared Function Listar_Todos_Detalles(ByVal IdLiquidacion As Object) As DataTable
+        Return Datos.Tabla("SELECT d.*, d.cuenta AS codigo, d.cuenta_nombre AS descripcion, d.dh AS tipo FROM liquidacion_detalle d WHERE d.idliquidacion = @id ORDER BY d.liquidacion_item",
+                           "@id", FilasCompras.Id(IdLiquidacion))
+    End Function
+
+    Public Shared Function Obtener_Cabecera(ByVal IdLiquidacion As Object) As Liquidacion_BE
+        Dim BE = Datos.Obtener(Of Liquidacion_BE)("SELECT * FROM liquidacion WHERE idliquidacion = @id", "@id", FilasCompras.Id(IdLiquidacion))
+        If BE Is Nothing Then Return New Liquidacion_BE
+        BE.Detalles = Datos.Lista(Of Liquidacion_BE.DetalleBE)("SELECT * FROM liquidacion_detalle WHERE idliquidacion = @id ORDER BY liquidacion_item", "@id", BE.IdLiquidacion)
+        Return BE
+    End Function
+
+    ''' <summary>Inserts the settlement and its lines, with the voucher that records it (BE_Vou.IdVoucher when it has one); returns its id.</summary>
+    Public Shared Function Nuevo(ByVal BE As Liquidacion_BE, ByVal BE_Prov As List(Of Provision_BE.MovimientoBE), ByVal BE_Vou As Voucher_BE, ByVal BE_CtaBcoMov As List(Of Movimiento_Cuenta_Banco_BE)) As Integer
+        Using l As New Datos.Lote()
+            BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "CREACION")
+            If BE.IdVoucher = 0 Then BE.IdVoucher = Voucher(BE_Vou)
+            BE.IdLiquidacion = l.Insertar("INSERT INTO liquidacion (" & Campos & ", idempresa, idauditoria) VALUES (@" & Campos.Replace(", ", ", @") & ", @e, @IdAuditoria)",
+                                          Datos.DeBE(BE, "@e", Datos.IdEmpresa()))
+            Detalles(l, BE)
+            l.Confirmar()
+        End Using
+        Return BE.IdLiquidacion
+    End Function
+
+    Public Shared Function Actualiza(ByVal BE As Liquidacion_BE, ByVal BE_Prov As List(Of Provision_BE.MovimientoBE), ByVal BE_Vou As Voucher_BE, ByVal BE_CtaBcoMov As List(Of Movimiento_Cuenta_Banco_BE)) As Boolean
+        Using l As New Datos.Lote()
+            BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "MODIFICACION")
+            If BE.IdVoucher = 0 Then BE.IdVoucher = Voucher(BE_Vou)
+            If l.Ejecutar("UPDATE liquidacion SET " & String.Join(", ", Campos.Split(","c).Select(Function(c) c.Trim() & " = @" & c.Trim())) & ", idauditoria = @IdAuditoria " &
+                          "WHERE idliquidacion = @IdLiquidacion", Datos.DeBE(BE)) = 0 Then Return False
+            Detalles(l, BE)
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
+    Private Const Campos As String = "fecha, glosa, codigo_estado, codigo_moneda, tipo_cambio, idvoucher, idproyecto, importe, idpersona, tipo_persona"
+
+    Private Const CamposDetalle As String = "liquidacion_item, dh, glosa, tipo_cambio, codigo_documento, documento, no_registrado, importe, codigo_moneda, idpersona, tipo_persona, " &
+        "centro_costo, codigo_banco, cuenta_banco, cheque, item, secuencia, idprovision, movimiento, cuenta, partida, codigo_concepto, analitico_contable, dtc, idauditoria_cheque_recibo, " &
+        "cuenta_nombre, partida_nombre, concepto_nombre, doc, persona, ingreso"
+
+    Private Shared Sub Detalles(ByVal l As Datos.Lote, ByVal BE As Liquidacion_BE)
+        If BE.Detalles Is Nothing Then Return
+        l.Ejecutar("DELETE FROM liquidacion_detalle WHERE idliquidacion = @id", "@id", BE.IdLiquidacion)
+        Dim n = 0
+        For Each d In BE.Detalles
+            n += 1
+            If d.Liquidacion_Item = 0 Then d.Liquidacion_Item = n
+            l.Ejecutar("INSERT INTO liquidacion_detalle (idliquidacion, " & CamposDetalle & ") VALUES (@id, @" & CamposDetalle.Replace(", ", ", @") & ")", Datos.DeBE(d, "@id", BE.IdLiquidacion))
+        Next
+    End Sub
+
+    Private Shared Function Voucher(ByVal BE_Vou As Voucher_BE) As Integer
+        If BE_Vou Is Nothing Then Return 0
+        Dim pr = BE_Vou.GetType().GetProperty("IdVoucher")
+        Return If(pr Is Nothing, 0, FilasCompras.Id(pr.GetValue(BE_Vou, Nothing)))
+    End Function
+
+End Class

@@ -1,0 +1,39 @@
+''' <summary>Purchase requests: recorded (Solicitud_Edit), sent to the approver Aprobaciones_BL names and approved from
+''' the approver's tray (bandejaAprobacionSC).</summary>
+Public Class SolicitudTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    Friend Shared Function Registrar(ByVal Producto As String) As Integer
+        Dim BE As New Compra_Solicitud_BE With {.Fecha_Solicitud = Today, .Fecha_entrega = Today.AddDays(3), .Codigo_moneda = "01", .Tipo_cambio = 3.5D,
+                                                .Titulo_uso = "PRUEBA COMPRAS", .Codigo_Estado = "03"}
+        BE.Detalles = New List(Of Compra_Solicitud_BE.DetalleBE) From {New Compra_Solicitud_BE.DetalleBE With {.Codigo_Producto = Producto, .Descripcion_Articulo = "PAPEL BOND A4",
+                      .IdAlmacen = 1, .Cantidad_Solicitada = 10, .Codigo_UniMed = "UND", .Importe_total = 500}}
+        Return Compra_Solicitud_BL.Nuevo(BE, Nothing)
+    End Function
+
+    <Fact>
+    Public Sub Solicitud_registrada_se_envia_y_se_aprueba()
+        Dim id = Registrar("P" & Now.Ticks)
+        Dim fila = Compra_Solicitud_BL.Listar_Todos_Cabecera(Today, Today, "a.codigo_estado<>'05'").Select("idsolicitud=" & id)(0)
+        Assert.Equal(500D, CDec(fila("importe_total")))
+        Assert.Equal("N", fila("flag_aprobado"))
+
+        Dim aprobadores = Aprobaciones_BL.traerAprobadores(500, "01")
+        Assert.Contains("ADMIN", aprobadores.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codigo_usuario"))))
+        Assert.Empty(Aprobaciones_BL.traerAprobadores(50000, "01").Rows)
+
+        Compra_Solicitud_BL.envioAprobacion(id, "ADMIN")
+        Dim pendiente = Compra_Solicitud_BL.aprobacionesPedientesPorUsuario("ADMIN").Select("idsolicitud=" & id)
+        Assert.Single(pendiente)
+        Assert.True(Compra_Solicitud_BL.aprobarSC(id, pendiente(0)("idauditoria")))
+        Dim BE = Compra_Solicitud_BL.Obtener_Cabecera(id)
+        Assert.Equal("S", BE.Flag_Aprobado)
+        Assert.Equal("25", BE.Codigo_Estado)
+        Assert.Equal(10D, BE.Detalles(0).Cantidad_Solicitada)
+        Assert.Empty(Compra_Solicitud_BL.aprobacionesPedientesPorUsuario("ADMIN").Select("idsolicitud=" & id))
+    End Sub
+
+End Class
