@@ -96,15 +96,16 @@ BEGIN
   END LOOP;
 END $$;
 
--- Text compared with a number (a varchar column with an int parameter): as numbers, as T-SQL does.
+-- Text compared with a number (a varchar column with an int parameter): as numbers, as T-SQL does
+-- ('' counts as 0).
 DO $$
 DECLARE op text; fn text; t text;
 BEGIN
   FOREACH t IN ARRAY ARRAY['smallint', 'integer', 'bigint', 'numeric'] LOOP
     FOREACH op IN ARRAY ARRAY['=', '<>', '<', '<=', '>', '>='] LOOP
       fn := 'tsql_' || t || '_' || md5(op);
-      EXECUTE format('CREATE FUNCTION public.%I(a text, b %s) RETURNS boolean LANGUAGE sql IMMUTABLE AS $f$ SELECT a::numeric %s b $f$', fn || '_l', t, op);
-      EXECUTE format('CREATE FUNCTION public.%I(a %s, b text) RETURNS boolean LANGUAGE sql IMMUTABLE AS $f$ SELECT a %s b::numeric $f$', fn || '_r', t, op);
+      EXECUTE format('CREATE FUNCTION public.%I(a text, b %s) RETURNS boolean LANGUAGE sql IMMUTABLE AS $f$ SELECT COALESCE(NULLIF(trim(a), ''''), ''0'')::numeric %s b $f$', fn || '_l', t, op);
+      EXECUTE format('CREATE FUNCTION public.%I(a %s, b text) RETURNS boolean LANGUAGE sql IMMUTABLE AS $f$ SELECT a %s COALESCE(NULLIF(trim(b), ''''), ''0'')::numeric $f$', fn || '_r', t, op);
       EXECUTE format('CREATE OPERATOR public.%s (LEFTARG = text, RIGHTARG = %s, FUNCTION = public.%I)', op, t, fn || '_l');
       EXECUTE format('CREATE OPERATOR public.%s (LEFTARG = %s, RIGHTARG = text, FUNCTION = public.%I)', op, t, fn || '_r');
     END LOOP;

@@ -85,9 +85,11 @@ CREATE TABLE mb_demo.producto_ficha_tecnica (codigo_producto varchar(30) PRIMARY
 -- minimum and maximum stock of a product in a warehouse
 CREATE TABLE mb_demo.producto_tope (idalmacen int NOT NULL, codigo_producto varchar(30) NOT NULL, minimo numeric(18,4) DEFAULT 0,
     maximo numeric(18,4) DEFAULT 0, PRIMARY KEY (idalmacen, codigo_producto));
--- sizes and colours a model (codigo_padre) comes in
-CREATE TABLE mb_demo.producto_talla_color (codigo_producto varchar(30) NOT NULL, iditem_talla int NOT NULL, iditem_color int NOT NULL,
-    PRIMARY KEY (codigo_producto, iditem_talla, iditem_color));
+-- sizes and colours of a development order (idod) and the quantity of each pair
+CREATE TABLE mb_demo.orden_desarrollo_talla (idod int NOT NULL, idtalla int NOT NULL, PRIMARY KEY (idod, idtalla));
+CREATE TABLE mb_demo.orden_desarrollo_color (idod int NOT NULL, idcolor int NOT NULL, PRIMARY KEY (idod, idcolor));
+CREATE TABLE mb_demo.orden_desarrollo_talla_color (idod int NOT NULL, idcolor int NOT NULL, idtalla int NOT NULL, cantidad int DEFAULT 0,
+    PRIMARY KEY (idod, idcolor, idtalla));
 
 INSERT INTO mb_demo.unidad_medida (codigo_unimed, unidad_medida, abreviado, codigo_tributario, flag_predeterminado) VALUES
     ('UND', 'UNIDAD', 'UND', 'NIU', 'S'), ('KG', 'KILOGRAMO', 'KG', 'KGM', 'N'), ('MT', 'METRO', 'MT', 'MTR', 'N'), ('CJA', 'CAJA', 'CJA', 'BX', 'N');
@@ -108,8 +110,10 @@ INSERT INTO mb_demo.familia_grupo (idcategoria, idlinea, idsublinea, idgrupo, gr
 INSERT INTO mb_demo.marca (codigo_marca, marca, abreviado, flag_marca_tienda) VALUES (1, 'TELVIZO', 'TEL', 'S'), (2, 'GENERICA', 'GEN', 'N');
 INSERT INTO mb_demo.temporada (codigotemporada, temporada, abreviado, flag_nuevo) VALUES (1, 'VERANO', 'V', 'S'), (2, 'INVIERNO', 'I', 'N');
 INSERT INTO mb_demo.coleccion (idcoleccion, coleccion, abreviado) VALUES (1, 'BASICA', 'BAS');
-INSERT INTO mb_demo.caracteristica (idcaracteristica, caracteristica, identificador, flag_planificacion) VALUES (1, 'COLOR', 'COLOR', 'S'), (2, 'TALLA', 'TALLA', 'S');
-INSERT INTO mb_demo.caracteristica_item (iditem, idcaracteristica, item, abreviado) VALUES (1, 1, 'AZUL', 'AZ'), (2, 1, 'NEGRO', 'NG'), (3, 2, '30', '30'), (4, 2, '32', '32');
+INSERT INTO mb_demo.caracteristica (idcaracteristica, caracteristica, identificador, flag_planificacion) VALUES (9, 'BULTO', 'BULTOS', 'N'), (17, 'COLOR', 'COLOR', 'S'),
+    (18, 'TALLA', 'TALLA', 'S'), (30, 'VIGENCIA', 'VIGENCIA', 'N'), (31, 'SUBCATEGORIA', 'SUBCATEGORIA', 'N'), (32, 'MATERIAL', 'MATERIAL', 'N'), (33, 'TEMPORADA', 'TEMPORADAS', 'N');
+INSERT INTO mb_demo.caracteristica_item (iditem, idcaracteristica, item, abreviado) VALUES (1, 17, 'AZUL', 'AZ'), (2, 17, 'NEGRO', 'NG'), (3, 18, '30', '30'), (4, 18, '32', '32'),
+    (5, 30, 'REGULAR', 'REG'), (6, 31, 'CASUAL', 'CAS'), (7, 32, 'DENIM', 'DEN'), (8, 33, 'VERANO', 'V'), (9, 9, 'CAJA', 'CJA');
 SELECT setval(pg_get_serial_sequence('mb_demo.' || t, c), 100) FROM (VALUES ('familia_segmento_sunat', 'idsegmento_sunat'), ('familia_familia_sunat', 'idfamilia_sunat'),
     ('familia_clase_sunat', 'idclase_sunat'), ('familia_categoria', 'idcategoria'), ('marca', 'codigo_marca'), ('temporada', 'codigotemporada'),
     ('coleccion', 'idcoleccion'), ('caracteristica', 'idcaracteristica'), ('caracteristica_item', 'iditem')) AS s(t, c);
@@ -122,4 +126,4 @@ INSERT INTO mb_demo.producto (codigo_producto, producto, nombre_producto, abrevi
      'ROPA', 'PANTALONES', 'JEANS', 'CLASICO', 'TELVIZO', 'UNIDAD', 'VERANO', 'BASICA', 'NEGRO', '32', 'NACIONAL', 89.90),
     ('2000100001', 'ZAPATILLA URBANA', 'ZAPATILLA URBANA', 'ZAP URB', 'UND', 2, 1, 1, NULL, 2, '7750000000035', NULL, NULL, 1, 2, 1,
      'CALZADO', 'ZAPATILLAS', 'URBANAS', NULL, 'GENERICA', 'UNIDAD', 'INVIERNO', 'BASICA', NULL, NULL, 'IMPORTADO', 149.00);
-INSERT INTO mb_demo.producto_caracteristica (codigo_producto, idcaracteristica, iditem) VALUES ('1000100001', 1, 1), ('1000100001', 2, 3), ('1000100002', 1, 2), ('1000100002', 2, 4);
+INSERT INTO mb_demo.producto_caracteristica (codigo_producto, idcaracteristica, iditem) VALUES ('1000100001', 17, 1), ('1000100001', 18, 3), ('1000100002', 17, 2), ('1000100002', 18, 4);

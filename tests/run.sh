@@ -18,7 +18,7 @@ passed=0; failed=0; status=0
 for dll in tests/*/bin/Debug/*Tests.dll; do
   name=$(basename "$dll" .dll)
   rm -f "/tmp/$name.xml"
-  (cd "$(dirname "$dll")" && timeout 900 mono "$runner" "$name.dll" -noappdomain -parallel none -xml "/tmp/$name.xml") || status=1
+  (cd "$(dirname "$dll")" && timeout 900 mono "$runner" "$name.dll" -noshadow -parallel none -xml "/tmp/$name.xml") || status=1
   [ -f "/tmp/$name.xml" ] || { failed=$((failed+1)); continue; }
   p=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -o 'passed="[0-9]*"' | grep -o '[0-9]*')
   f=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -oE ' (failed|errors)="[0-9]*"' | grep -o '[0-9]*' | awk '{s+=$1} END {print s+0}')

@@ -327,29 +327,31 @@ Public Module Definiciones
     End Enum
 
     ''' <summary>
-    ''' Tipo de persona que se graba con Persona_BL.
+    ''' Tipo de persona que se graba con Persona_BL. Los documentos usan 1 cliente, 2 proveedor y 3
+    ''' trabajador; el tercero toma el 4.
     ''' </summary>
     Public Enum TipoPersona As Integer
-        Tercero = 1
+        Tercero = 4
     End Enum
 
     ''' <summary>
-    ''' Tipo de persona de un documento de venta.
+    ''' Tipo de persona de un documento de venta (Tipo_Persona: 1 es cliente).
     ''' </summary>
     Public Enum TipoPersona_BE As Integer
         Cliente = 1
     End Enum
 
     ''' <summary>
-    ''' Tipo de sucursal (appSetting idtipo_sucursal), que decide el canal de venta.
+    ''' Tipo de sucursal (appSetting idtipo_sucursal), que decide el canal de venta. Los numeros son
+    ''' los que FacturarPedidos compara con idtipo_sucursal (9 administracion, canal 9).
     ''' </summary>
     Public Enum TipoSucursal_BE As Integer
-        Administracion = 1
-        ChefExpress = 2
+        ChefExpress = 1
+        CrediExpress = 2
         SalchiExpress = 3
-        CrediExpress = 4
-        DigitalStore = 5
-        ChefDelivery = 6
+        DigitalStore = 4
+        Administracion = 9
+        ChefDelivery = 10
     End Enum
 
     ''' <summary>

@@ -593,6 +593,8 @@ Partial Public Module General
         CadenaPrecio = 5353
         ListaCanalCliente = 5354
         MONEDA = 5355
+
+        Productos2 = 5356
     End Enum
 
     ''' <summary>
@@ -1275,6 +1277,15 @@ Partial Public Module General
         Cueros = 750
         DraraVia = 751
         TORVOVO = 752
+
+        Olivar = 755
+        Zalsalix = 756
+        RenvaVo = 757
+        R_Zentazo = 758
+        Food_Express = 759
+        Jesus = 760
+        SOLREBEX = 761
+        Ralrorex = 762
     End Enum
 
     ''' <summary>
@@ -1380,6 +1391,13 @@ Partial Public Module General
         ParteSinDetalleCosto = 5074
         ParteSinDetalleSinStockKIPUPERU = 5075
         ParteConDetalleSinCosto = 5076
+
+        Alm_Parte_ALL = 5077
+        Rpt_ParteProyectoCosto_IMP = 5078
+        Alm_Parte_Salida_GRANDE = 5079
+        ALM_Alternado = 5080
+        Rpt_ParteProyectoCantidad_Imp = 5081
+        Alm_Parte_Salida_CHICO = 5082
     End Enum
 
     ''' <summary>

@@ -122,7 +122,7 @@ Partial Public Class AnalisisVentas
         ccVentasMensuales.Refresh()
     End Sub
 
-    Private Sub CheckEdit1_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub CheckEdit1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckEdit1.CheckedChanged
         If CheckEdit1.Checked = True Then
             PivotGridControl1.OptionsView.ShowRowTotals = True
             PivotGridControl1.OptionsView.ShowRowGrandTotals = True

@@ -5,7 +5,7 @@
 Public Class AuditoriaTransferencias
     Dim TB As New DataTable
     Dim msg_error As String
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.Varios_BL
 
     Public Sub inicio()
         ' The default range runs from the 1st of the current month through today, with no time

@@ -157,7 +157,7 @@ Partial Public Class AvanceMeta
     ''' Option Strict Off, and a misspelled member or wrong argument fails at run time instead of at
     ''' compile time.
     ''' </summary>
-    Private BL As Object
+    Private BL As New TelviZo.BusinessLogic.Venta_BL
 
     ''' <summary>
     ''' InitializeComponent creates every WithEvents field declared above. Until it returns they are

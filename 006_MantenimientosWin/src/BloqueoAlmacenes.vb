@@ -12,7 +12,7 @@ Public Class BloqueoAlmacenes
     ''' <summary>
     ''' Untyped, so calls such as traerTodos, Anula and eliminar are resolved only at run time.
     ''' </summary>
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.Almacen_BL
 
 #Region "Codigo IU"
 

@@ -1,7 +1,7 @@
 Public Class BloqueoAlmacenesEdit
     Dim BE
     Dim TB As New DataTable
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.Almacen_BL
     Private _id As Integer
 
 

@@ -402,7 +402,7 @@ Salir:
     ''' Copies the main address into the delivery address each time the address field loses focus,
     ''' overwriting any earlier delivery address.
     ''' </summary>
-    Private Sub txtDireccion_LostFocus(sender As Object, e As EventArgs)
+    Private Sub txtDireccion_LostFocus(sender As Object, e As EventArgs) Handles txtDireccion.LostFocus
         txtDireccionEntrega.EditValue = txtDireccion.EditValue
     End Sub
 

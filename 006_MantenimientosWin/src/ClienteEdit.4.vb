@@ -66,7 +66,7 @@ Partial Public Class ClienteEdit
 
 
 
-    Private Sub cboPais_Actualizado(Valor As String)
+    Private Sub cboPais_Actualizado(Valor As String) Handles cboPais.Actualizado
         If cboPais.Codigo <> Nothing Then
             ' The department picker is cleared before being refiltered to level-1 rows
             ' (tipo_ubigeo=1) of the chosen country. Each lower level is cleared the same way when
@@ -81,7 +81,7 @@ Partial Public Class ClienteEdit
 
     End Sub
 
-    Private Sub cboDepartamento_Actualizado(Valor As String)
+    Private Sub cboDepartamento_Actualizado(Valor As String) Handles cboDepartamento.Actualizado
         cboProvincia.Limpiar()
         If cboDepartamento.Tabla IsNot Nothing Then
             If cboDepartamento.Tabla.Rows.Count > 0 Then
@@ -96,7 +96,7 @@ Partial Public Class ClienteEdit
         End If
     End Sub
 
-    Private Sub cboProvincia_Actualizado(Valor As String)
+    Private Sub cboProvincia_Actualizado(Valor As String) Handles cboProvincia.Actualizado
         cboDistrito.Limpiar()
         If cboProvincia.Tabla IsNot Nothing Then
 
@@ -109,7 +109,7 @@ Partial Public Class ClienteEdit
         End If
     End Sub
 
-    Private Sub cboDistrito_Actualizado(Valor As String)
+    Private Sub cboDistrito_Actualizado(Valor As String) Handles cboDistrito.Actualizado
         ' The ubigeo box is blanked first, so it stays empty when the district picker has no table
         ' or no rows.
         txtUbigeo.Text = ""
@@ -126,7 +126,7 @@ Partial Public Class ClienteEdit
         End If
     End Sub
 
-    Private Sub cmdPerJuridica_Click(sender As Object, e As EventArgs)
+    Private Sub cmdPerJuridica_Click(sender As Object, e As EventArgs) Handles cmdPerJuridica.Click
         ' "N" marks a company and "S" a natural person. The flag is set before Cargar_Tipo_Persona
         ' runs, and the buttons and check boxes are kept in step with it.
         Flag_PNatural = "N"
@@ -138,7 +138,7 @@ Partial Public Class ClienteEdit
         btnPerNatural.Checked = False
     End Sub
 
-    Private Sub cmdPerNatural_Click(sender As Object, e As EventArgs)
+    Private Sub cmdPerNatural_Click(sender As Object, e As EventArgs) Handles cmdPerNatural.Click
         Flag_PNatural = "S"
         Cargar_Tipo_Persona()
         cmdPerNatural.BackColor = Color.LightYellow
@@ -149,7 +149,7 @@ Partial Public Class ClienteEdit
 
 
 
-    Private Sub cbZona_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub cbZona_EditValueChanged(sender As Object, e As EventArgs) Handles cbZona.EditValueChanged
         Dim idzona As String = "0"
         If cbZona.EditValue Is Nothing Then
             idzona = "0"
@@ -172,7 +172,7 @@ Partial Public Class ClienteEdit
         End If
     End Sub
 
-    Private Sub cbArea_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub cbArea_EditValueChanged(sender As Object, e As EventArgs) Handles cbArea.EditValueChanged
 
         Dim idzona As String = "0"
         If cbZona.EditValue Is Nothing Then
@@ -242,7 +242,7 @@ Partial Public Class ClienteEdit
         End If
     End Sub
 
-    Private Sub btnAgregar_Click(sender As Object, e As EventArgs)
+    Private Sub btnAgregar_Click(sender As Object, e As EventArgs) Handles btnAgregar.Click
         ' Checks run in field order and stop at the first missing value, focusing that field. A
         ' row is added only when country, department, province, district, zone, agency and address
         ' are all set; the observation is optional.
@@ -317,7 +317,7 @@ Partial Public Class ClienteEdit
 
     End Sub
 
-    Private Sub btnEliminar_Click(sender As Object, e As EventArgs)
+    Private Sub btnEliminar_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
         ' A focused SECUENCIA of 0 is taken as no selection. Otherwise the first row whose
         ' SECUENCIA matches is deleted.
         If gvPrincipal.GetFocusedRowCellValue("SECUENCIA") <> 0 Then
@@ -337,7 +337,7 @@ Partial Public Class ClienteEdit
         End If
     End Sub
 
-    Private Sub cboPais2_Actualizado(Valor As String)
+    Private Sub cboPais2_Actualizado(Valor As String) Handles cboPais2.Actualizado
         If cboPais2.Codigo <> Nothing Then
             cboDepartamento2.Limpiar()
             Dim PaisUbigeo As String = cboPais2.Tabla.Rows(0)("codigo_ubigeo_real")
@@ -348,7 +348,7 @@ Partial Public Class ClienteEdit
         End If
     End Sub
 
-    Private Sub cboDepartamento2_Actualizado(Valor As String)
+    Private Sub cboDepartamento2_Actualizado(Valor As String) Handles cboDepartamento2.Actualizado
         cboProvincia2.Limpiar()
         If cboDepartamento2.Tabla IsNot Nothing Then
             If cboDepartamento2.Tabla.Rows.Count > 0 Then
@@ -359,7 +359,7 @@ Partial Public Class ClienteEdit
         End If
     End Sub
 
-    Private Sub cboProvincia2_Actualizado(Valor As String)
+    Private Sub cboProvincia2_Actualizado(Valor As String) Handles cboProvincia2.Actualizado
         cboDistrito2.Limpiar()
         If cboProvincia2.Tabla IsNot Nothing Then
 
@@ -372,7 +372,7 @@ Partial Public Class ClienteEdit
         End If
     End Sub
 
-    Private Sub cboDistrito2_Actualizado(Valor As String)
+    Private Sub cboDistrito2_Actualizado(Valor As String) Handles cboDistrito2.Actualizado
         txtUbigeo2.Text = ""
         If cboDistrito2.Tabla IsNot Nothing Then
             If cboDistrito2.Tabla.Rows.Count > 0 Then

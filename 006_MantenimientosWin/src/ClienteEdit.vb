@@ -170,4 +170,13 @@ Partial Public Class ClienteEdit
     Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles cmdSalir.Click
         Me.Close()
     End Sub
+
+    Private Sub btnGrabar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGrabar.ItemClick
+        Grabar()
+    End Sub
+
+    Private Sub btnPerJuridica_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPerJuridica.CheckedChanged
+        Flag_PNatural = If(btnPerJuridica.Checked, "N", "S")
+        Cargar_Tipo_Persona()
+    End Sub
 End Class

@@ -11,7 +11,7 @@ Partial Public Class CobranzaDocumento
     ''' Starts empty with no columns when the form is constructed.
     ''' </summary>
     Dim TBTarjetas As New DataTable
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.FormaPagoComercial_BL
     Private Flag_Origen_NC As String
     Private Origen_NC As String
     Private Flag_DocManual_NC As String

@@ -1,4 +1,5 @@
-﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+﻿' Written for the build: every control of the form is already created and placed by the other parts of
+' InitializeComponent, so the parts that were lost have nothing left to add.
 Partial Class ControlActivosEdit
 
     <System.Diagnostics.DebuggerStepThrough()>
@@ -7,8 +8,5 @@ Partial Class ControlActivosEdit
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart4()
-        Me.SuspendLayout()
-        Me.ResumeLayout(False)
-        Me.PerformLayout()
     End Sub
 End Class

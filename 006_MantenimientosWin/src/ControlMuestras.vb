@@ -9,7 +9,7 @@ Public Class ControlMuestras
     Dim TB As New DataTable
     Dim TBAlmacenes As New DataTable
     Dim msg_error As String
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.Kardex_BL
     Public Sub inicio()
         TBAlmacenes = Almacen_BL.Lista_CB_Externo(False, "", 0)
         cbAlmacen.Properties.DataSource = TBAlmacenes

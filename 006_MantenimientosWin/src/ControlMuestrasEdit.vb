@@ -14,7 +14,7 @@ Public Class ControlMuestrasEdit
     ''' </summary>
     Dim msg_error As String
     Dim filtro As String
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.Kardex_BL
     Dim _IdPersona As Integer
     Dim _IdAlmacen As String
     Dim _FechaInicio As DateTime

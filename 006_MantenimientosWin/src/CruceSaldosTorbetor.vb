@@ -12,7 +12,7 @@ Public Class CruceSaldosTorbetor
     ''' Both workers share this field, and an empty value means success.
     ''' </summary>
     Dim msg_error As String
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.ConsultasStock_BL
 
     Sub inicio()
 

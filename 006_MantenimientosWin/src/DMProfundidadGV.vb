@@ -18,7 +18,7 @@ Public Class DMProfundidadGV
     ''' </summary>
     Dim TB As New DataTable
     Dim msg_error As String
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.VentasBI_BL
 
     Sub New()
         InitializeComponent()

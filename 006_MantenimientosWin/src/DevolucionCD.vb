@@ -33,7 +33,7 @@ Public Class DevolucionCD
     Dim msg_error As String
     Dim BE As New Kardex_BE
     Dim BEMovimiento As New Almacen_Movimiento_BE
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.Reposiciones_BL
 #End Region
 
 #Region " Funciones "

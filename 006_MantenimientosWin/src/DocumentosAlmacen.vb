@@ -9,7 +9,7 @@ Imports DevExpress.XtraEditors
 Public Class DocumentosAlmacen
     Private BE As Object
     Private TB As New DataTable
-    Private BL As Object
+    Private BL As New TelviZo.BusinessLogic.Kardex_BL
     Private _id As Integer
 #Region "Atributos"
     Private msg_error As String

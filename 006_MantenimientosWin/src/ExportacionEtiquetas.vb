@@ -13,7 +13,7 @@ Public Class ExportacionEtiquetas
     Dim TB As New DataTable
     Dim TBEtiquetas As New DataTable
     Dim msg_error As String
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.ListaPrecio_BL
 
     Public Sub inicio()
 

@@ -379,14 +379,14 @@ Partial Public Class FacturarGuiasMasiva
                                                                      "a.idsucursal='" & ConfigurationManager.AppSettings("idsucursal") & "'",
                                                                      cboEmpresas.EditValue)
         If TBSeries.Rows.Count > 0 Then
-            CBSeries.Properties.DataSource = TBSeries
-            CBSeries.ItemIndex = 0
+            cboSeries.Properties.DataSource = TBSeries
+            cboSeries.ItemIndex = 0
             ' The first series is selected. The next number is its numero_actual plus 1, and a
             ' non-numeric value gives 1 because Val returns 0.
             TXTNumero_Documento.EditValue = (Val(TBSeries.Rows(0).Item("numero_actual")) + 1)
 
         Else
-            CBSeries.Properties.DataSource = Nothing
+            cboSeries.Properties.DataSource = Nothing
             ' With no series the number is 0 and the user is told to add one.
             TXTNumero_Documento.EditValue = 0
             AlertControl1.Show(Me, "Proceso denegado", "Debes ingresar una serie para generar este documento.", "", My.Resources.problema)

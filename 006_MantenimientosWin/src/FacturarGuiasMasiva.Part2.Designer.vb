@@ -1,10 +1,8 @@
-﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+﻿' Written for the build: every control of the form is already created and placed by the other parts of
+' InitializeComponent, so the parts that were lost have nothing left to add.
 Partial Class FacturarGuiasMasiva
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart2()
-        Me.SuspendLayout()
-        Me.ResumeLayout(False)
-        Me.PerformLayout()
     End Sub
 End Class

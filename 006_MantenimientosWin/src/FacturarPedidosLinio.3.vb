@@ -192,7 +192,7 @@ Partial Public Class FacturarPedidosLinio
     End Sub
 
 
-    Private Sub busDocumento_Actualizado(Valor As System.String)
+    Private Sub busDocumento_Actualizado(Valor As System.String) Handles busDocumento.Actualizado
         ' Series are reloaded before reasons, and both only when a document code is set.
         If busDocumento.Codigo <> Nothing Then
             Serie()
@@ -239,7 +239,7 @@ Partial Public Class FacturarPedidosLinio
         End Try
     End Sub
 
-    Private Sub cboMotivo_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub cboMotivo_EditValueChanged(sender As Object, e As EventArgs) Handles cboMotivo.EditValueChanged
         configurarMotivos()
     End Sub
     ''' <summary>

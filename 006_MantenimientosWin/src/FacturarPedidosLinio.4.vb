@@ -69,7 +69,7 @@ Partial Public Class FacturarPedidosLinio
 
     End Sub
 #End Region
-    Private Sub cbFormaPago_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub cbFormaPago_EditValueChanged(sender As Object, e As EventArgs) Handles cbFormaPago.EditValueChanged
         ' Recalculates only after init is set and only when the term really changes.
         If init Then
             If cbFormaPago.EditValue <> cbFormaPago.OldEditValue Then

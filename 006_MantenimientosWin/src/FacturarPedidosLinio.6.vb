@@ -442,7 +442,7 @@ Partial Public Class FacturarPedidosLinio
 
     End Sub
 
-    Private Sub cboEmpresas_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub cboEmpresas_EditValueChanged(sender As Object, e As EventArgs) Handles cboEmpresas.EditValueChanged
         ' Restricts the detail grid to the lines of the chosen company.
         Dim strFiltro As String = "[idempresa]=" & cboEmpresas.EditValue
         gvDetalle.Columns("idempresa").FilterInfo = New ColumnFilterInfo(ColumnFilterType.Custom, Nothing, strFiltro, cboEmpresas.Text)

@@ -40,7 +40,7 @@ Partial Public Class FacturarPedidosLinio
     End Sub
 #End Region
 
-    Private Sub busCliente_Actualizado1(ByVal Valor As String)
+    Private Sub busCliente_Actualizado1(ByVal Valor As String) Handles busCliente.Actualizado
         ' Val turns an empty or non-numeric code into 0, so no customer lookup runs.
         If Val(busCliente.Codigo) > 0 Then
             'Cargando datos de cliente   

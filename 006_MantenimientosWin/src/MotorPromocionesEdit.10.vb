@@ -266,4 +266,32 @@ Partial Public Class MotorPromocionesEdit
         End If
     End Sub
 
+    Private Sub btnProductoExportar2_Click(sender As Object, e As EventArgs) Handles btnProductoExportar2.Click
+        Dim tempfile As String = My.Computer.FileSystem.GetTempFileName.ToString() + "_" + cbTipoPromocion.Properties.GetDisplayText(cbTipoPromocion.EditValue) + "_MotorPromocionesProductos2.xlsx"
+        Me.gvListaProductos2.ExportToXlsx(tempfile)
+        Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
+        Process.Start(tempfile)
+    End Sub
+
+    Private Sub btnProductoImportar2_Click(sender As Object, e As EventArgs) Handles btnProductoImportar2.Click
+        Dim f As New MotorPromocionesImportar
+        f.Entity = "Producto"
+        f.ShowDialog()
+        If f.Tag = 1 Then
+            For Each row As DataRow In f.Tabla.Rows
+                If Not TBProductos22.AsEnumerable.Where(Function(c) c("CODIGO_PRODUCTO") = row("CODIGO_PRODUCTO")).Any Then
+                    TBProductos22.Rows.Add(Id, row("CODIGO_PRODUCTO"), DBNull.Value, True)
+                End If
+            Next
+        End If
+    End Sub
+
+    Private Sub chkFlagValeGenerico_CheckedChanged(sender As Object, e As EventArgs) Handles chkFlagValeGenerico.CheckedChanged
+        If chkFlagValeGenerico.Checked = True Then
+            txtCodigoValeGenerico.Enabled = True
+        Else
+            txtCodigoValeGenerico.EditValue = ""
+            txtCodigoValeGenerico.Enabled = False
+        End If
+    End Sub
 End Class

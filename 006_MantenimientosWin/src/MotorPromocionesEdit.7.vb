@@ -221,7 +221,7 @@ Partial Public Class MotorPromocionesEdit
 
     End Sub
 
-    Private Sub chkTipoProductoActivo_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub chkTipoProductoActivo_EditValueChanged(sender As Object, e As EventArgs) Handles chkTipoProductoActivo.EditValueChanged
 
         Me.gvTipoProducto.CloseEditor()
         Me.gvTipoProducto.UpdateCurrentRow()

@@ -111,7 +111,7 @@ Partial Public Class MotorPromocionesEdit
 
     End Sub
 
-    Private Sub gcListaNegraProductos_Click(sender As Object, e As EventArgs)
+    Private Sub gcListaNegraProductos_Click(sender As Object, e As EventArgs) Handles gcListaNegraProductos.Click
 
     End Sub
     ''' <summary>

@@ -7,7 +7,7 @@ Imports DevExpress.XtraPrinting
 Public Class Obsolescencia
     Dim TB As New DataTable
     Dim msg_error As String
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.Kardex_BL
 
 #Region "Inicio"
     Sub inicio()

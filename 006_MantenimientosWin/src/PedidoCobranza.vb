@@ -95,7 +95,7 @@ Partial Public Class PedidoCobranza
     ''' Each form instance gets its own table, which has no columns or rows until they are added.
     ''' </summary>
     Dim TBTarjetas As New DataTable
-    Dim BL As Object
+    Dim BL As New TelviZo.BusinessLogic.FormaPagoComercial_BL
 
     Dim Flag_Origen_NC As String
     Dim Origen_NC As String

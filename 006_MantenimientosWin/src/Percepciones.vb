@@ -4,7 +4,7 @@ Imports TelviZo.BusinessEntities
 Public Class Percepciones
     Private TB As New DataTable
     Private msg_error As String
-    Private BL As Object
+    Private BL As New TelviZo.BusinessLogic.Documento_Transaccion_BL
 
 #Region "Nuevo"
 

@@ -347,7 +347,7 @@ Partial Public Class Planeamiento_BA
 
         gvDetalle.BestFitColumns()
     End Sub
-    Private Sub gvDetalle_RowCellClick(sender As System.Object, e As DevExpress.XtraGrid.Views.Grid.RowCellClickEventArgs)
+    Private Sub gvDetalle_RowCellClick(sender As System.Object, e As DevExpress.XtraGrid.Views.Grid.RowCellClickEventArgs) Handles gvDetalle.RowCellClick
         ' Only a click in the season column opens the product editor.
         If e.Column.FieldName = "temporada" Then
             Dim FrmProducto As New ProductoBA

@@ -28,11 +28,12 @@ End Module
 Public Class Principal
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents MenuPrincipal As New MenuStrip
+    Public ReadOnly MenuPrincipal As New MenuStrip
 
     Public Sub New()
         Text = "TelviZo ERP"
         IsMdiContainer = True
+        Size = New Size(1200, 800)
         WindowState = FormWindowState.Maximized
         MainMenuStrip = MenuPrincipal
         Controls.Add(MenuPrincipal)

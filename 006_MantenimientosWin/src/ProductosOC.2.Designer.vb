@@ -67,4 +67,6 @@ Partial Class ProductosOC
     Friend WithEvents gcDetalleH As DevExpress.XtraGrid.GridControl
     Friend WithEvents gvDetalleH As DevExpress.XtraGrid.Views.Grid.GridView
     Friend WithEvents GridColumn23 As DevExpress.XtraGrid.Columns.GridColumn
+    Private Filas As DataRow()
+    Private IdAlmacen As Integer
 End Class

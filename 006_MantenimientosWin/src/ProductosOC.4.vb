@@ -319,7 +319,7 @@ Partial Public Class ProductosOC
         End If
 
     End Sub
-    Private Sub btnImportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnImportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportar.ItemClick
 
         ' Importing needs both a selected order and loaded detail rows.
         If Not (gvCabecera.GetFocusedRowCellValue("idorden") > 0 And gvDetalle.RowCount > 0) Then

@@ -91,7 +91,7 @@ Partial Public Class ProductosOC_Ventas
     ''' <summary>
     ''' This runs on a worker thread, so the work it starts must not touch form controls.
     ''' </summary>
-    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         hilo_inicio()
     End Sub
 
@@ -99,11 +99,11 @@ Partial Public Class ProductosOC_Ventas
     ''' Completion runs back on the thread that started the worker, where the grid and alerts can be
     ''' updated.
     ''' </summary>
-    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         hilo_fin()
     End Sub
 
-    Private Sub btnEditar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnEditar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEditar.ItemClick
         editor = True
         gvDetalle.ShowEditor()
     End Sub
@@ -135,11 +135,11 @@ Partial Public Class ProductosOC_Ventas
         End If
     End Sub
 
-    Private Sub BackgroundWorker2_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BackgroundWorker2_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
         buscaProductos_inicio()
     End Sub
 
-    Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
         buscaProductos_fin()
     End Sub
 
@@ -168,11 +168,11 @@ Partial Public Class ProductosOC_Ventas
         ' The file opens in whatever program Windows associates with .xls.
         System.Diagnostics.Process.Start(archivo_temporal)
     End Sub
-    Private Sub btnExportar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnExportar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportar.ItemClick
         Exportar()
     End Sub
 
-    Private Sub btnMarca_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnMarca_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMarca.ItemClick
         Dim entregar As Decimal = 0.0
         Dim entregado As Decimal = 0.0
 

@@ -16,7 +16,7 @@ Public Class Promociones
     ''' Declared without a type, so calls such as Anula, eliminar and traerTodos are resolved at run
     ''' time.
     ''' </summary>
-    Private BL
+    Private BL As New TelviZo.BusinessLogic.MotorPromociones_BL
 #Region "Procedimientos"
 
     Public Sub inicio()

@@ -9,7 +9,7 @@ Public Class RPL
     Dim sucursales As String
     Dim empresas As String = ""
     Dim almacenes As String = ""
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.ConsultasStock_BL
     Dim BLPlantillas As New TelviZo.BusinessLogic.PlantillaERP_BL
     Dim BLKardex As New TelviZo.BusinessLogic.Kardex_BL
 

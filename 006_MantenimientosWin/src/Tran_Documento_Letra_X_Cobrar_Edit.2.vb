@@ -152,6 +152,10 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
         Actualizar_Labels()
     End Sub
 
+    Private Sub spFrecuencia_EditValueChanged(sender As Object, e As EventArgs) Handles spFrecuencia.EditValueChanged
+        Actualizar_Labels()
+    End Sub
+
 #Region "Funciones"
     Public Sub Valida_Usuario()
         Try

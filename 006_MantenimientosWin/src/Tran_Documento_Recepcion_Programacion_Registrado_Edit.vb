@@ -161,17 +161,17 @@ Partial Public Class Tran_Documento_Recepcion_Programacion_Registrado_Edit
             Estados = TB_Estados.Select("codigo_estado='09'")
             ' id_color holds an ARGB integer, so the stored value supplies the alpha as well as
             ' the colour.
-            BandedGridView1.FormatConditions(0).Appearance.BackColor = Drawing.Color.FromArgb(Estados(0).Item("id_color"))
+            BandedGridView1.FormatConditions(0).Appearance.BackColor = System.Drawing.Color.FromArgb(Estados(0).Item("id_color"))
 
             En_Programacion_rows = TB_Estados.Select("codigo_estado='14'")
-            BandedGridView1.FormatConditions(1).Appearance.BackColor = Drawing.Color.FromArgb(En_Programacion_rows(0).Item("id_color"))
+            BandedGridView1.FormatConditions(1).Appearance.BackColor = System.Drawing.Color.FromArgb(En_Programacion_rows(0).Item("id_color"))
 
 
             Programado_Rows = TB_Estados.Select("codigo_estado='26'")
-            BandedGridView1.FormatConditions(2).Appearance.BackColor = Drawing.Color.FromArgb(Programado_Rows(0).Item("id_color"))
+            BandedGridView1.FormatConditions(2).Appearance.BackColor = System.Drawing.Color.FromArgb(Programado_Rows(0).Item("id_color"))
 
             Completo_Rows = TB_Estados.Select("codigo_estado='05'")
-            BandedGridView1.FormatConditions(3).Appearance.BackColor = Drawing.Color.FromArgb(Completo_Rows(0).Item("id_color"))
+            BandedGridView1.FormatConditions(3).Appearance.BackColor = System.Drawing.Color.FromArgb(Completo_Rows(0).Item("id_color"))
 
             Actualizar()
         Catch ex As Exception

@@ -307,23 +307,23 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
             busCliente.Focus()
         End If
     End Sub
-    Private Sub LabelControl16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LabelControl16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelControl16.Click
 
     End Sub
 
-    Private Sub LabelControl5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LabelControl5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelControl5.Click
 
     End Sub
 
-    Private Sub busDocumento_Disposed(sender As Object, e As EventArgs)
+    Private Sub busDocumento_Disposed(sender As Object, e As EventArgs) Handles busDocumento.Disposed
 
     End Sub
 
-    Private Sub busDocumento_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub busDocumento_KeyDown(sender As Object, e As KeyEventArgs) Handles busDocumento.KeyDown
 
     End Sub
 
-    Private Sub busDocumento_Load(sender As Object, e As EventArgs)
+    Private Sub busDocumento_Load(sender As Object, e As EventArgs) Handles busDocumento.Load
 
     End Sub
 
@@ -335,7 +335,7 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
     ''' Fills in the customer's default salesperson. An idvendedor of 0 or less clears the
     ''' salesperson.
     ''' </summary>
-    Private Sub busCliente_Actualizado(Valor As String)
+    Private Sub busCliente_Actualizado(Valor As String) Handles busCliente.Actualizado
         If busCliente.Codigo <> "" Then
             ' Reads only the first row of the customer lookup table.
             If busCliente.Tabla.Rows(0)("idvendedor") > 0 Then
@@ -348,7 +348,7 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
     End Sub
 
 
-    Private Sub btnRetencion_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub btnRetencion_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRetencion.ItemClick
         retencion()
     End Sub
 End Class

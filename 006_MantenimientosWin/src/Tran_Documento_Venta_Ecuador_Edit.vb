@@ -179,4 +179,8 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
             _Id_Registro = value
         End Set
     End Property
+
+    Private Sub Tran_Documento_Venta_Ecuador_Edit_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Inicio()
+    End Sub
 End Class

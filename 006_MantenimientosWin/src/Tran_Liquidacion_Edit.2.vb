@@ -1,5 +1,4 @@
 Imports System.Configuration
-Imports SPM = TelviZo.BusinessEntities
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessEntities.Definiciones
 Imports TelviZo.BusinessLogic

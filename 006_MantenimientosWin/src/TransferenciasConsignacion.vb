@@ -11,7 +11,7 @@ Public Class TransferenciasConsignacion
     Dim BE As New Kardex_BE
     Dim BEMovimiento As New Almacen_Movimiento_BE
     Dim BLPedidos As New Pedidos_BL
-    Dim BL
+    Dim BL As New TelviZo.BusinessLogic.Pedidos_BL
 
     Private _idmodulo As Integer
 

@@ -16,7 +16,7 @@ Public Class TransferenciasConsignacionComercial
     Dim BEMovimiento As New Almacen_Movimiento_BE
     Dim BLPedidos As New Pedidos_BL
 
-    Dim BL As Object
+    Dim BL As New TelviZo.BusinessLogic.Pedidos_BL
     Private _idmodulo As Integer
     Public Property Idmodulo() As Integer
         Get

@@ -19,7 +19,7 @@ Public Class TransferenciasTiendas
 
     Dim BE As New Kardex_BE
     Dim BEMovimiento As New Almacen_Movimiento_BE
-    Dim BL As Object
+    Dim BL As New TelviZo.BusinessLogic.Reposiciones_BL
 
     Dim TbArchivos As New DataTable
     Dim Path As String = "C:\\Torberio-Data\\"

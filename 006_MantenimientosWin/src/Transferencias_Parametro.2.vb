@@ -107,7 +107,7 @@ Partial Public Class Transferencias_Parametro
 
     End Sub
 
-    Private Sub sePeriodoRol_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub sePeriodoRol_EditValueChanged(sender As Object, e As EventArgs) Handles sePeriodoRol.EditValueChanged
 
         Dim periodo = sePeriodoRol.Value
         LLenarRolPeriodo(periodo)

@@ -71,4 +71,5 @@ Partial Class VentaRapidaNuevaNCLocal
     Friend WithEvents EditorRow10 As DevExpress.XtraVerticalGrid.Rows.EditorRow
     Friend WithEvents EditorRow11 As DevExpress.XtraVerticalGrid.Rows.EditorRow
     Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Public Resultado As Object
 End Class

@@ -1,4 +1,3 @@
-Imports SPM = TelviZo.MantEntities
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
 Imports TelviZo.Utils

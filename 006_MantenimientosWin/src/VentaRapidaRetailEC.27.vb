@@ -3,7 +3,6 @@ Imports System.Data.SqlClient
 Imports System.Runtime.InteropServices
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraReports.UI
-Imports SPM = Utilitarios.ProyectoInfo
 Imports DevExpress.Utils
 Imports TelviZo.BusinessLogic
 Imports TelviZo.BusinessEntities

@@ -7,7 +7,7 @@ Public Class analisisTRF
 
   Dim TB As New DataTable
   Dim msg_error As String
-  Dim BL ' CLASE
+  Dim BL As New TelviZo.BusinessLogic.Reposiciones_BL ' CLASE
   Dim BLInterfaces As New Interfaces_BL
 
   Sub inicio()

@@ -5,10 +5,11 @@ Public Class AnalisisCompras_BL
     ' Lines of valid orders, amounts in soles and dollars (h: header, a: line).
     Private Const Lineas As String = "SELECT h.idorden, h.numero_orden, h.codigo_documento, h.fecha_emision, h.fecha_entrega, h.fecha_vencimiento, h.idpersona, p.persona, h.codigo_moneda, " &
         "m.abreviado AS moneda, h.tipo_cambio, h.local_exterior, h.idproyecto, h.codigo_estado, e.estado, a.codigo_producto, a.descripcion_articulo AS producto, a.marca, a.codigo_unimed, " &
-        "a.cantidad, a.cantidad_atendida, a.cantidad - a.cantidad_atendida AS pendiente, a.precio_unitario, a.porc_descuento AS dscto, a.importe_total AS precio_total, a.centro_costo, a.partida, " &
+        "pr.categoria, pr.linea, pr.sublinea, pr.coleccion, pr.codigo_padre, pr.codigo_barras, a.cantidad, a.cantidad_atendida, a.cantidad - a.cantidad_atendida AS pendiente, a.precio_unitario, a.porc_descuento AS dscto, a.importe_total AS precio_total, a.centro_costo, a.partida, " &
         "CASE WHEN h.codigo_moneda = '01' THEN a.importe_total ELSE a.importe_total * h.tipo_cambio END AS importe_soles, " &
         "CASE WHEN h.codigo_moneda = '02' THEN a.importe_total ELSE a.importe_total / NULLIF(h.tipo_cambio, 0) END AS importe_dolares " &
         "FROM compras_orden_cabecera h JOIN compras_orden_detalle a ON a.idorden = h.idorden LEFT JOIN persona p ON p.idpersona = h.idpersona " &
+        "LEFT JOIN producto pr ON pr.codigo_producto = a.codigo_producto " &
         "LEFT JOIN moneda m ON m.codigo_moneda = h.codigo_moneda LEFT JOIN estado e ON e.codigo_estado = h.codigo_estado WHERE h.codigo_estado <> '05' AND h.flag_aprobado = 'S'"
 
     ''' <summary>Each product of the order (IdOrden 0: of every order) with what was ordered, received and is pending; Filtro over a/h.</summary>
@@ -27,8 +28,8 @@ Public Class AnalisisCompras_BL
                            "@n", FilasCompras.Id(Numero_OC), "@c", CStr(If(Codigo, "")), "@f", If(TypeOf Flag_Corporativo Is Boolean, If(CBool(Flag_Corporativo), "S", "N"), CStr(If(Flag_Corporativo, ""))))
     End Function
 
-    ''' <summary>The top products bought in the period by quantity (C) or amount (I), descending (D) or ascending (A), with their
-    ''' share and running share of the amount; Cadena is given SQL over a (the lines).</summary>
+    ''' <summary>The top products bought in the period by quantity (C) or amount (I), descending (D) or ascending (A);
+    ''' Cadena is given SQL over a (the lines).</summary>
     Public Shared Function rankingProducto(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Topx As Object, ByVal Importe_Cantidad As String, ByVal Asc_Desc As String, ByVal Cadena As String) As DataTable
         Dim orden = If(Importe_Cantidad = "C", "cantidad", "importe_soles") & If(Asc_Desc = "A", " ASC", " DESC")
         Return Ranking("SELECT x.codigo_producto, MAX(x.producto) AS producto, MAX(x.marca) AS marca, SUM(x.cantidad) AS cantidad, SUM(x.importe_soles) AS importe_soles, " &
@@ -41,7 +42,7 @@ Public Class AnalisisCompras_BL
         Return Datos.Tabla(Lineas & " AND a.codigo_producto = @p ORDER BY h.fecha_emision DESC", "@p", CStr(If(Codigo_Producto, "")))
     End Function
 
-    ''' <summary>The top suppliers of the period by amount in soles, with their share; Filtro is given SQL over a (the header).</summary>
+    ''' <summary>The top suppliers of the period by amount in soles; Filtro is given SQL over a (the header).</summary>
     Public Shared Function rankingProveedor(ByVal Top As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
         Return Ranking("SELECT a.idpersona, p.persona, COUNT(*) AS cantidad, SUM(CASE WHEN a.codigo_moneda = '01' THEN a.importe_total ELSE a.importe_total * a.tipo_cambio END) AS importe_soles, " &
                        "SUM(CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE a.importe_total / NULLIF(a.tipo_cambio, 0) END) AS importe_dolares FROM compras_orden_cabecera a " &
@@ -49,24 +50,17 @@ Public Class AnalisisCompras_BL
                        Datos.Filtro(Filtro) & " GROUP BY a.idpersona, p.persona ORDER BY importe_soles DESC", Top, FechaIni, FechaFin)
     End Function
 
-    ''' <summary>ABC of the products bought in the period by amount in soles (A up to 80%, B up to 95%, C the rest); Filtro over i (the header).</summary>
+    ''' <summary>The products bought in the period by amount in soles (importe_consumo), largest first, for the ABC the screen
+    ''' computes; Filtro is given SQL over i (the header).</summary>
     Public Shared Function ABCCompras(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Dim dt = Ranking("SELECT a.codigo_producto, MAX(a.descripcion_articulo) AS producto, MAX(a.marca) AS marca, SUM(a.cantidad) AS cantidad, " &
-                         "SUM(CASE WHEN i.codigo_moneda = '01' THEN a.importe_total ELSE a.importe_total * i.tipo_cambio END) AS importe_soles, " &
-                         "SUM(CASE WHEN i.codigo_moneda = '02' THEN a.importe_total ELSE a.importe_total / NULLIF(i.tipo_cambio, 0) END) AS importe_dolares FROM compras_orden_cabecera i " &
-                         "JOIN compras_orden_detalle a ON a.idorden = i.idorden WHERE i.codigo_estado <> '05' AND i.flag_aprobado = 'S'" & Compra_Orden_BL.Fechas("i.fecha_emision", FechaIni, FechaFin) &
-                         Datos.Filtro(Filtro) & " GROUP BY a.codigo_producto ORDER BY importe_soles DESC", Nothing, FechaIni, FechaFin)
-        dt.Columns.Add("precio_promedio", GetType(Decimal))
-        dt.Columns.Add("abc", GetType(String))
-        For Each r As DataRow In dt.Rows
-            r("precio_promedio") = If(CDec(r("cantidad")) = 0, 0D, CDec(r("importe_soles")) / CDec(r("cantidad")))
-            r("abc") = If(CDec(r("porc_acumulado")) <= 80, "A", If(CDec(r("porc_acumulado")) <= 95, "B", "C"))
-        Next
-        For Each c In {"importe_soles:importe_consumo", "porc_soles:porc_consumo_soles", "porc_acumulado:porc_acumulado_consumo_soles", "acumulado_soles:acumulado_consumo_soles"}
-            dt.Columns.Add(c.Split(":"c)(1), GetType(Decimal), "[" & c.Split(":"c)(0) & "]")
-        Next
-        dt.AcceptChanges()
-        Return dt
+        Return Ranking("SELECT a.codigo_producto, MAX(a.descripcion_articulo) AS producto, MAX(a.marca) AS marca, MAX(pr.categoria) AS categoria, MAX(pr.linea) AS linea, " &
+                       "MAX(pr.codigo_barras) AS codigo_barras, SUM(a.cantidad) AS cantidad, AVG(a.porc_descuento) AS dscto, " &
+                       "SUM(CASE WHEN i.codigo_moneda = '01' THEN a.importe_total ELSE a.importe_total * i.tipo_cambio END) AS importe_consumo, " &
+                       "SUM(CASE WHEN i.codigo_moneda = '02' THEN a.importe_total ELSE a.importe_total / NULLIF(i.tipo_cambio, 0) END) AS importe_dolares, " &
+                       "SUM(CASE WHEN i.codigo_moneda = '01' THEN a.importe_total ELSE a.importe_total * i.tipo_cambio END) / NULLIF(SUM(a.cantidad), 0) AS precio_promedio " &
+                       "FROM compras_orden_cabecera i JOIN compras_orden_detalle a ON a.idorden = i.idorden LEFT JOIN producto pr ON pr.codigo_producto = a.codigo_producto " &
+                       "WHERE i.codigo_estado <> '05' AND i.flag_aprobado = 'S'" & Compra_Orden_BL.Fechas("i.fecha_emision", FechaIni, FechaFin) & Datos.Filtro(Filtro) &
+                       " GROUP BY a.codigo_producto ORDER BY importe_consumo DESC", Nothing, FechaIni, FechaFin)
     End Function
 
     ''' <summary>Every line of the orders of the period (of the supplier; 0 any) with request and approval data.</summary>
@@ -76,19 +70,27 @@ Public Class AnalisisCompras_BL
                            "o.importe_descuento_global, o.flag_enviado_torbetor AS FLAG_ENVIADO_TORBETOR, s.numero_solicitud, s.fecha_solicitud AS fecha_emision_solicitud FROM (" & Lineas &
                            Compra_Orden_BL.Fechas("h.fecha_emision", FechaIni, FechaFin) & " AND (@p = 0 OR h.idpersona = @p)) x JOIN compras_orden_cabecera o ON o.idorden = x.idorden " &
                            "LEFT JOIN compras_orden_detalle d ON d.idorden = x.idorden AND d.codigo_producto = x.codigo_producto LEFT JOIN compras_solicitud_cabecera s ON s.idsolicitud = d.idsolicitud " &
-                           "ORDER BY x.fecha_emision, x.numero_orden", "@p", IdProveedor, "@ini", FechaIni, "@fin", FechaFin)
+                           "ORDER BY x.fecha_emision, x.numero_orden", "@p", IdProveedor, "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
-    ''' <summary>The requests of the year by state: each request with the number of requests in its state.</summary>
+    ''' <summary>The requests of the year counted by state, in one row: a column per state (its name, spaces as "_") and total_SC.</summary>
     Public Shared Function analisisEstadoSolicitudes(ByVal Anio As Integer) As DataTable
-        Dim dt = Compra_Solicitud_BL.Listar_Todos_Cabecera(New Date(Anio, 1, 1), New Date(Anio, 12, 31), "a.codigo_estado <> '05'")
-        dt.Columns.Add("cantidad_estado", GetType(Integer))
-        dt.Columns.Add("cantidad_sc", GetType(Integer))
-        For Each r As DataRow In dt.Rows
-            r("cantidad_estado") = dt.Select("codigo_estado = '" & CStr(r("codigo_estado")) & "'").Length
-            r("cantidad_sc") = dt.Rows.Count
+        Dim conteo = Datos.Tabla("SELECT COALESCE(e.estado, a.codigo_estado) AS estado, COUNT(*) AS cantidad FROM compras_solicitud_cabecera a LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
+                                 "WHERE a.fecha_solicitud >= @ini AND a.fecha_solicitud < @fin GROUP BY COALESCE(e.estado, a.codigo_estado) ORDER BY 1",
+                                 "@ini", New Date(Anio, 1, 1), "@fin", New Date(Anio + 1, 1, 1))
+        Dim dt As New DataTable
+        Dim total = 0
+        For Each r As DataRow In conteo.Rows
+            dt.Columns.Add(CStr(r("estado")).Replace(" ", "_"), GetType(Integer))
+            total += CInt(r("cantidad"))
         Next
-        dt.AcceptChanges()
+        dt.Columns.Add("total_SC", GetType(Integer))
+        Dim fila = dt.NewRow()
+        For Each r As DataRow In conteo.Rows
+            fila(CStr(r("estado")).Replace(" ", "_")) = CInt(r("cantidad"))
+        Next
+        fila("total_SC") = total
+        dt.Rows.Add(fila)
         Return dt
     End Function
 
@@ -97,30 +99,15 @@ Public Class AnalisisCompras_BL
         Return Datos.Tabla("SELECT x.numero_orden, x.fecha_emision, x.persona, x.moneda, x.estado, x.codigo_producto, x.producto, COALESCE(z.centro_costo, x.centro_costo) AS centro_costo, " &
                            "COALESCE(z.centro_costo, x.centro_costo) AS nombre_cc, x.importe_soles * COALESCE(z.porcentaje, 100) / 100 AS importe FROM (" & Lineas &
                            Compra_Orden_BL.Fechas("h.fecha_emision", FechaIni, FechaFin) & ") x LEFT JOIN compras_orden_detalle_distribucion z ON z.idorden = x.idorden AND z.codigo_producto = x.codigo_producto " &
-                           "ORDER BY x.fecha_emision", "@ini", FechaIni, "@fin", FechaFin)
+                           "ORDER BY x.fecha_emision", "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
-    ' The first Top rows (Nothing: all) of the grouped query, with each row's order, share of the amount in soles and running share.
+    ' The first Top rows (Nothing or 0: all) of the grouped query; the screens number them and compute the shares.
     Private Shared Function Ranking(ByVal Sql As String, ByVal Top As Object, ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
-        Dim dt = Datos.Tabla(Sql, "@ini", FechaIni, "@fin", FechaFin)
+        Dim dt = Datos.Tabla(Sql, "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
         Dim n = If(Top Is Nothing OrElse Val(Top.ToString()) <= 0, Integer.MaxValue, CInt(Math.Min(Val(Top.ToString()), Integer.MaxValue)))
         For i = dt.Rows.Count - 1 To n Step -1
             dt.Rows.RemoveAt(i)
-        Next
-        Dim total = dt.Rows.Cast(Of DataRow).Sum(Function(r) If(IsDBNull(r("importe_soles")), 0D, CDec(r("importe_soles"))))
-        dt.Columns.Add("orden", GetType(Integer))
-        dt.Columns.Add("porc_soles", GetType(Decimal))
-        dt.Columns.Add("acumulado_soles", GetType(Decimal))
-        dt.Columns.Add("porc_acumulado", GetType(Decimal))
-        Dim acumulado = 0D
-        For i = 0 To dt.Rows.Count - 1
-            Dim r = dt.Rows(i)
-            Dim v = If(IsDBNull(r("importe_soles")), 0D, CDec(r("importe_soles")))
-            acumulado += v
-            r("orden") = i + 1
-            r("porc_soles") = If(total = 0, 0D, Math.Round(v * 100 / total, 2))
-            r("acumulado_soles") = acumulado
-            r("porc_acumulado") = If(total = 0, 0D, Math.Round(acumulado * 100 / total, 2))
         Next
         dt.AcceptChanges()
         Return dt

@@ -25,13 +25,13 @@ Public Class Aprobaciones_BL
     ''' <summary>The group and level that approve the order's accounts (grupo, nivel), lowest level first.</summary>
     Public Shared Function traerAprobadoresGrupoNivel(ByVal IdOrden As Object) As DataTable
         Return Datos.Tabla("SELECT DISTINCT c.idgrupo_aprobacion AS grupo, d.nivel FROM compras_orden_detalle o JOIN grupo_aprobacion_cuenta c ON c.cuenta = o.cuenta " &
-                           "JOIN aprobaciones_detalle d ON d.idgrupo_aprobacion = c.idgrupo_aprobacion WHERE o.idorden = @id ORDER BY d.nivel", "@id", CInt(Val(If(IdOrden, 0).ToString())))
+                           "JOIN aprobaciones_detalle d ON d.idgrupo_aprobacion = c.idgrupo_aprobacion WHERE o.idorden = @id ORDER BY d.nivel", "@id", FilasCompras.Id(IdOrden))
     End Function
 
     ''' <summary>The rule with its levels; an empty entity when none.</summary>
     Public Shared Function traeAprobacionPoriD(ByVal IdAprobacion As Object) As Aprobaciones_BE
         Dim BE = Datos.Obtener(Of Aprobaciones_BE)("SELECT a.*, g.nombre_grupo FROM aprobaciones a LEFT JOIN grupo_aprobacion g ON g.idgrupo_aprobacion = a.idgrupo_aprobacion " &
-                                                   "WHERE a.idaprobacion = @id", "@id", CInt(Val(If(IdAprobacion, 0).ToString())))
+                                                   "WHERE a.idaprobacion = @id", "@id", FilasCompras.Id(IdAprobacion))
         If BE Is Nothing Then Return New Aprobaciones_BE
         BE.Detalles = Datos.Lista(Of Aprobaciones_BE.AprobacionesDetalle_BE)("SELECT * FROM aprobaciones_detalle WHERE idaprobacion = @id ORDER BY secuencia_aprobacion", "@id", BE.Idaprobacion)
         Return BE
@@ -48,7 +48,7 @@ Public Class Aprobaciones_BL
 
     Public Shared Function traerDetalleAprobaciones(ByVal IdAprobacion As Object) As DataTable
         Return Datos.Tabla("SELECT d.idaprobacion, d.secuencia_aprobacion, d.idgrupo_aprobacion, g.nombre_grupo, d.nivel, d.requerido, d.no_requerido, d.tipo_aprobador FROM aprobaciones_detalle d " &
-                           "LEFT JOIN grupo_aprobacion g ON g.idgrupo_aprobacion = d.idgrupo_aprobacion WHERE d.idaprobacion = @id ORDER BY d.nivel, d.secuencia_aprobacion", "@id", CInt(Val(If(IdAprobacion, 0).ToString())))
+                           "LEFT JOIN grupo_aprobacion g ON g.idgrupo_aprobacion = d.idgrupo_aprobacion WHERE d.idaprobacion = @id ORDER BY d.nivel, d.secuencia_aprobacion", "@id", FilasCompras.Id(IdAprobacion))
     End Function
 
     Public Shared Function nuevo(ByVal BE As Aprobaciones_BE) As Boolean
@@ -87,7 +87,7 @@ Public Class Aprobaciones_BL
     End Sub
 
     Public Shared Function anular(ByVal IdAprobacion As Object) As Boolean
-        Return Datos.Ejecutar("UPDATE aprobaciones SET codigo_estado = '05' WHERE idaprobacion = @id", "@id", CInt(Val(If(IdAprobacion, 0).ToString()))) > 0
+        Return Datos.Ejecutar("UPDATE aprobaciones SET codigo_estado = '05' WHERE idaprobacion = @id", "@id", FilasCompras.Id(IdAprobacion)) > 0
     End Function
 
     ''' <summary>The active groups (idgrupo_aprobacion, nombre_grupo, nombre).</summary>
@@ -99,17 +99,17 @@ Public Class Aprobaciones_BL
     ''' <summary>The group's users (codigo_usuario, nombre).</summary>
     Public Shared Function traerDetalleGrupoAprobacion(ByVal IdGrupo As Object) As DataTable
         Return Datos.Tabla("SELECT gu.idgrupo_aprobacion, gu.codigo_usuario, u.nombre FROM grupo_aprobacion_usuario gu LEFT JOIN usuario u ON u.codigo_usuario = gu.codigo_usuario " &
-                           "WHERE gu.idgrupo_aprobacion = @g ORDER BY gu.codigo_usuario", "@g", CInt(Val(If(IdGrupo, 0).ToString())))
+                           "WHERE gu.idgrupo_aprobacion = @g ORDER BY gu.codigo_usuario", "@g", FilasCompras.Id(IdGrupo))
     End Function
 
     ''' <summary>The accounts the group approves (cuenta, idplancontable, descripcion).</summary>
     Public Shared Function traerCuentasContablesPorGrupo(ByVal IdGrupo As Object) As DataTable
         Return Datos.Tabla("SELECT c.idgrupo_aprobacion, c.cuenta, c.idplancontable FROM grupo_aprobacion_cuenta c WHERE c.idgrupo_aprobacion = @g ORDER BY c.cuenta",
-                           "@g", CInt(Val(If(IdGrupo, 0).ToString())))
+                           "@g", FilasCompras.Id(IdGrupo))
     End Function
 
     Public Shared Function traerGrupoAprobacionPorID(ByVal IdGrupo As Object) As Aprobaciones_BE
-        Dim BE = Datos.Obtener(Of Aprobaciones_BE)("SELECT * FROM grupo_aprobacion WHERE idgrupo_aprobacion = @g", "@g", CInt(Val(If(IdGrupo, 0).ToString())))
+        Dim BE = Datos.Obtener(Of Aprobaciones_BE)("SELECT * FROM grupo_aprobacion WHERE idgrupo_aprobacion = @g", "@g", FilasCompras.Id(IdGrupo))
         If BE Is Nothing Then Return New Aprobaciones_BE
         BE.Grupos = Datos.Lista(Of Aprobaciones_BE.AprobacionesGrupos_BE)("SELECT idgrupo_aprobacion, codigo_usuario FROM grupo_aprobacion_usuario WHERE idgrupo_aprobacion = @g", "@g", BE.Idgrupo_aprobacion)
         BE.Cuentas_contables = Datos.Lista(Of Aprobaciones_BE.AprobacionCuentaContable_BE)("SELECT idgrupo_aprobacion, cuenta FROM grupo_aprobacion_cuenta WHERE idgrupo_aprobacion = @g", "@g", BE.Idgrupo_aprobacion)
@@ -154,12 +154,12 @@ Public Class Aprobaciones_BL
     ''' <summary>The rules that use the group ("" when none): a group in use can't be annulled.</summary>
     Public Shared Function buscarGrupoenAprobacion(ByVal IdGrupo As Object) As String
         Dim dt = Datos.Tabla("SELECT DISTINCT a.glosa FROM aprobaciones a JOIN aprobaciones_detalle d ON d.idaprobacion = a.idaprobacion WHERE d.idgrupo_aprobacion = @g AND a.codigo_estado = '01'",
-                             "@g", CInt(Val(If(IdGrupo, 0).ToString())))
+                             "@g", FilasCompras.Id(IdGrupo))
         Return String.Join(", ", dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
     End Function
 
     Public Shared Function anulaGrupoAprobacion(ByVal IdGrupo As Object) As Boolean
-        Return Datos.Ejecutar("UPDATE grupo_aprobacion SET codigo_estado = '05' WHERE idgrupo_aprobacion = @g", "@g", CInt(Val(If(IdGrupo, 0).ToString()))) > 0
+        Return Datos.Ejecutar("UPDATE grupo_aprobacion SET codigo_estado = '05' WHERE idgrupo_aprobacion = @g", "@g", FilasCompras.Id(IdGrupo)) > 0
     End Function
 
     ''' <summary>The group that approves purchases charged to the account (Idgrupo_aprobacion 0 when none).</summary>
@@ -170,7 +170,7 @@ Public Class Aprobaciones_BL
     End Function
 
     Public Shared Function traerTipoAprobador(ByVal Id As Object) As Aprobaciones_BE.AprobacionesTipo_BE
-        Return If(Datos.Obtener(Of Aprobaciones_BE.AprobacionesTipo_BE)("SELECT * FROM aprobaciones_tipo WHERE idtipo_aprobacion = @id", "@id", CInt(Val(If(Id, 0).ToString()))),
+        Return If(Datos.Obtener(Of Aprobaciones_BE.AprobacionesTipo_BE)("SELECT * FROM aprobaciones_tipo WHERE idtipo_aprobacion = @id", "@id", FilasCompras.Id(Id)),
                   New Aprobaciones_BE.AprobacionesTipo_BE)
     End Function
 

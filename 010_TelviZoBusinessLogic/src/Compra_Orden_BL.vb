@@ -20,7 +20,8 @@ Public Class Compra_Orden_BL
         "a.flag_aprobado, a.codigo_estado, e.estado, am.usuario, am.usuario AS idusuario, a.usuario_aprobador AS aprobador, a.usuario_aprobador_ppto, " &
         "a.flag_ppto, DATEDIFF(day, GETDATE(), a.fecha_entrega) AS dias_restantes, a.obs_atendido, a.obs_cerrado, a.obs_rechazado, " &
         "a.flag_complementaria, a.nroordenorigen AS NroOrdenOrigen, a.flag_sin_interface, a.mes_gasto AS mes_ppto, a.flag_comparativo, a.observacion, " &
-        "a.flag_predistribuida, a.local_exterior, a.idbandeja, a.importe_total, a.importe_impuesto, a.idempresa " &
+        "a.flag_predistribuida, a.local_exterior, a.idbandeja, a.importe_total, a.importe_impuesto, a.idempresa, " &
+        "(SELECT MIN(al.almacen) FROM compras_orden_detalle x JOIN almacen al ON al.idalmacen = x.idalmacen WHERE x.idorden = a.idorden) AS almacen " &
         "FROM compras_orden_cabecera a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN persona p ON p.idpersona = a.idpersona " &
         "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
         "LEFT JOIN m_area_trabajo at ON at.area_trabajo = a.area_trabajo LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto " &
@@ -31,8 +32,9 @@ Public Class Compra_Orden_BL
         "b.cantidad - b.cantidad_atendida AS cantidad_pendiente, b.importe_ajuste, b.obs, b.codigo_unimed, b.codigo_estado, b.idsolicitud, b.numero_solicitud, b.idproforma, " &
         "b.idalmacen, b.fecha_entrega, b.centro_costo, b.partida, b.cuenta, b.idmaquinaria, b.idproyecto, " &
         "(SELECT SUM(z.cantidad_solicitada) FROM compras_orden_detalle_distribucion z WHERE z.idorden = b.idorden AND z.codigo_producto = b.codigo_producto) AS cantidad_distribuida, " &
-        "sd.cantidad_solicitada, sd.cantidad_atendida AS cantidad_atendida_solicitud, sc.idauditoria AS idauditoria_solicitud " &
-        "FROM compras_orden_detalle b LEFT JOIN compras_solicitud_detalle sd ON sd.idsolicitud = b.idsolicitud AND sd.codigo_producto = b.codigo_producto AND sd.idalmacen = b.idalmacen " &
+        "sd.cantidad_solicitada, sd.cantidad_atendida AS cantidad_atendida_solicitud, sc.idauditoria AS idauditoria_solicitud, al.abreviado, pr.codigo_barras, " &
+        "pr.categoria, pr.linea, pr.precio AS pvp FROM compras_orden_detalle b LEFT JOIN almacen al ON al.idalmacen = b.idalmacen " &
+        "LEFT JOIN producto pr ON pr.codigo_producto = b.codigo_producto LEFT JOIN compras_solicitud_detalle sd ON sd.idsolicitud = b.idsolicitud AND sd.codigo_producto = b.codigo_producto AND sd.idalmacen = b.idalmacen " &
         "LEFT JOIN compras_solicitud_cabecera sc ON sc.idsolicitud = b.idsolicitud"
 
     Friend Const Distribucion As String = "SELECT z.idorden, z.codigo_producto, z.secuencia, z.partida, z.idalmacen, z.cantidad_solicitada, z.centro_costo, z.idproyecto, " &
@@ -41,7 +43,7 @@ Public Class Compra_Orden_BL
     ''' <summary>Orders emitted between the dates (no date: all) that meet the given SQL filter over alias a.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla(Lista & Fechas("a.fecha_emision", FechaIni, FechaFin) & Datos.Filtro(Filtro) & " ORDER BY a.fecha_emision DESC, a.idorden DESC",
-                           "@ini", FechaIni, "@fin", FechaFin)
+                           "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
     ''' <summary>The same list without the orders already in the import's table of purchases (column idorden).</summary>
@@ -57,13 +59,13 @@ Public Class Compra_Orden_BL
     End Function
 
     Public Shared Function Listar_Todos_Detalles(ByVal IdOrden As Object) As DataTable
-        Return Datos.Tabla(Detalle & " WHERE b.idorden = @id ORDER BY b.secuencia", "@id", CInt(Val(If(IdOrden, 0))))
+        Return Datos.Tabla(Detalle & " WHERE b.idorden = @id ORDER BY b.secuencia", "@id", FilasCompras.Id(IdOrden))
     End Function
 
     ''' <summary>Lines of the order with that number; Filtro is given SQL over b (the header).</summary>
     Public Shared Function Listar_Todos_Detalles3(ByVal Numero_Orden As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT c.*, b.codigo_estado AS estado_orden, b.idpersona FROM compras_orden_cabecera b JOIN (" & Detalle & ") c ON c.idorden = b.idorden " &
-                           "WHERE b.numero_orden = @n" & Datos.Filtro(Filtro) & " ORDER BY c.secuencia", "@n", CInt(Val(If(Numero_Orden, 0))))
+                           "WHERE b.numero_orden = @n" & Datos.Filtro(Filtro) & " ORDER BY c.secuencia", "@n", FilasCompras.Id(Numero_Orden))
     End Function
 
     ''' <summary>Lines of every order that meets the given filter over g (the header), with the order's data.</summary>
@@ -74,7 +76,7 @@ Public Class Compra_Orden_BL
     End Function
 
     Public Shared Function Listar_Todos_Detalles_Distribuciones(ByVal IdOrden As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(Distribucion & Datos.Filtro(Filtro) & " ORDER BY z.codigo_producto, z.secuencia", "@id", CInt(Val(If(IdOrden, 0))))
+        Return Datos.Tabla(Distribucion & Datos.Filtro(Filtro) & " ORDER BY z.codigo_producto, z.secuencia", "@id", FilasCompras.Id(IdOrden))
     End Function
 
     Public Shared Function Listar_Todos_Detalles_Distribuciones_centrocosto(ByVal IdOrden As Object) As DataTable
@@ -84,7 +86,7 @@ Public Class Compra_Orden_BL
     ''' <summary>The order with its lines (and their distributions), criteria and progress; an empty entity when none.</summary>
     Public Shared Function Obtener_Cabecera(ByVal IdOrden As Object) As Compra_Orden_BE
         Dim BE As New Compra_Orden_BE
-        Dim dt = Datos.Tabla("SELECT * FROM compras_orden_cabecera WHERE idorden = @id", "@id", CInt(Val(If(IdOrden, 0))))
+        Dim dt = Datos.Tabla("SELECT * FROM compras_orden_cabecera WHERE idorden = @id", "@id", FilasCompras.Id(IdOrden))
         If dt.Rows.Count = 0 Then Return BE
         Datos.Llenar(dt.Rows(0), BE)
         Dim dist = Listar_Todos_Detalles_Distribuciones(BE.IdOrden, "")
@@ -108,7 +110,7 @@ Public Class Compra_Orden_BL
     ''' <summary>Units per shop (branch) of each product of the order (pre-distribution).</summary>
     Public Shared Function Obtener_Dist_Tienda(ByVal IdOrden As Object) As DataTable
         Return Datos.Tabla("SELECT t.idorden, t.codigo_producto, t.idsucursal, s.sucursal, s.abreviado, t.cantidad FROM compras_orden_dist_tienda t " &
-                           "LEFT JOIN m_sucursales s ON s.idsucursal = t.idsucursal WHERE t.idorden = @id ORDER BY t.codigo_producto, t.idsucursal", "@id", CInt(Val(If(IdOrden, 0))))
+                           "LEFT JOIN m_sucursales s ON s.idsucursal = t.idsucursal WHERE t.idorden = @id ORDER BY t.codigo_producto, t.idsucursal", "@id", FilasCompras.Id(IdOrden))
     End Function
 
     ''' <summary>Inserts the order (numbered next in its document type) with its lines and distributions; returns its id.
@@ -201,9 +203,9 @@ Public Class Compra_Orden_BL
     ''' <summary>Annuls the order and its lines (state 05).</summary>
     Public Shared Function Anula(ByVal IdOrden As Object, ByVal IdAuditoria As Object, ByVal Documento As Object) As Boolean
         Using l As New Datos.Lote()
-            Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULACION", "ANULACION DE " & CStr(If(Documento, "")))
-            If l.Ejecutar("UPDATE compras_orden_cabecera SET codigo_estado = '05', idauditoria = @aud WHERE idorden = @id AND codigo_estado <> '05'", "@aud", aud, "@id", CInt(Val(If(IdOrden, 0)))) = 0 Then Return False
-            l.Ejecutar("UPDATE compras_orden_detalle SET codigo_estado = '05' WHERE idorden = @id", "@id", CInt(Val(If(IdOrden, 0))))
+            Dim aud = l.Auditar(FilasCompras.Id(IdAuditoria), "ANULACION", "ANULACION DE " & CStr(If(Documento, "")))
+            If l.Ejecutar("UPDATE compras_orden_cabecera SET codigo_estado = '05', idauditoria = @aud WHERE idorden = @id AND codigo_estado <> '05'", "@aud", aud, "@id", FilasCompras.Id(IdOrden)) = 0 Then Return False
+            l.Ejecutar("UPDATE compras_orden_detalle SET codigo_estado = '05' WHERE idorden = @id", "@id", FilasCompras.Id(IdOrden))
             l.Confirmar()
         End Using
         Return True
@@ -211,7 +213,7 @@ Public Class Compra_Orden_BL
 
     ''' <summary>Annulled from an approval tray: the order and its open trays.</summary>
     Public Shared Function anularOC(ByVal IdOrden As Object, ByVal IdAuditoria As Object) As Boolean
-        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '05' WHERE iddocumento = @id AND codigo_documento IN ('013', '023') AND codigo_estado = '03'", "@id", CInt(Val(If(IdOrden, 0))))
+        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '05' WHERE iddocumento = @id AND codigo_documento IN ('013', '023') AND codigo_estado = '03'", "@id", FilasCompras.Id(IdOrden))
         Return Anula(IdOrden, IdAuditoria, "BANDEJA DE APROBACION")
     End Function
 
@@ -223,7 +225,7 @@ Public Class Compra_Orden_BL
 
     Public Shared Function aprobarOC(ByVal IdOrden As Object, ByVal IdAuditoria As Object) As Boolean
         If Not Aprueba(IdOrden, IdAuditoria, "APROBADO DESDE LA BANDEJA") Then Return False
-        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '25' WHERE iddocumento = @id AND codigo_documento IN ('013', '023') AND codigo_estado = '03'", "@id", CInt(Val(If(IdOrden, 0))))
+        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '25' WHERE iddocumento = @id AND codigo_documento IN ('013', '023') AND codigo_estado = '03'", "@id", FilasCompras.Id(IdOrden))
         Return True
     End Function
 
@@ -231,8 +233,8 @@ Public Class Compra_Orden_BL
     Public Shared Function aprobarOCPPTO(ByVal IdOrden As Object, ByVal IdAuditoria As Object) As Boolean
         If Not Estado("UPDATE compras_orden_cabecera SET flag_ppto = 'S', idauditoria = @aud WHERE idorden = @id", IdOrden, IdAuditoria, "APROBACION PPTO") Then Return False
         Datos.Ejecutar("UPDATE compras_bandeja_detalle SET flag_aprobado = 'S', fecha_aprobacion = CURRENT_TIMESTAMP WHERE codigo_usuario = @u AND idbandeja IN " &
-                       "(SELECT idbandeja FROM compras_bandeja WHERE iddocumento = @id AND codigo_documento = 'PP')", "@u", Datos.Usuario(), "@id", CInt(Val(If(IdOrden, 0))))
-        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '25' WHERE iddocumento = @id AND codigo_documento = 'PP' AND codigo_estado = '03'", "@id", CInt(Val(If(IdOrden, 0))))
+                       "(SELECT idbandeja FROM compras_bandeja WHERE iddocumento = @id AND codigo_documento = 'PP')", "@u", Datos.Usuario(), "@id", FilasCompras.Id(IdOrden))
+        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '25' WHERE iddocumento = @id AND codigo_documento = 'PP' AND codigo_estado = '03'", "@id", FilasCompras.Id(IdOrden))
         Return True
     End Function
 
@@ -240,18 +242,18 @@ Public Class Compra_Orden_BL
     Public Shared Function desaprobarOC(ByVal IdOrden As Object, ByVal IdAuditoria As Object, ByVal Referencia As String) As Boolean
         If Not Estado("UPDATE compras_orden_cabecera SET flag_aprobado = 'N', flag_rechazado = 'S', obs_rechazado = @ref, codigo_estado = '03', idauditoria = @aud " &
                       "WHERE idorden = @id AND codigo_estado <> '05'", IdOrden, IdAuditoria, "DESAPROBACION", "@ref", Referencia) Then Return False
-        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '30' WHERE iddocumento = @id AND codigo_documento IN ('013', '023') AND codigo_estado IN ('03', '25')", "@id", CInt(Val(If(IdOrden, 0))))
+        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '30' WHERE iddocumento = @id AND codigo_documento IN ('013', '023') AND codigo_estado IN ('03', '25')", "@id", FilasCompras.Id(IdOrden))
         Return True
     End Function
 
     ''' <summary>Sends the order to one approver: a tray with that user, the order waits (29) for them.</summary>
     Public Shared Sub envioAprobacion(ByVal IdOrden As Object, ByVal Codigo_Usuario As String, ByVal IdAuditoria As Object)
-        Dim id = CInt(Val(If(IdOrden, 0)))
+        Dim id = FilasCompras.Id(IdOrden)
         Using l As New Datos.Lote()
             Dim doc = CStr(If(l.Escalar("SELECT codigo_documento FROM compras_orden_cabecera WHERE idorden = @id", "@id", id), "013"))
             Dim b = l.Insertar("INSERT INTO compras_bandeja (codigo_documento, iddocumento, usuario_envio) VALUES (@d, @id, @u)", "@d", doc, "@id", id, "@u", Datos.Usuario())
             l.Ejecutar("INSERT INTO compras_bandeja_detalle (idbandeja, codigo_usuario, nivel, requerido) VALUES (@b, @u, 1, 'S')", "@b", b, "@u", Codigo_Usuario)
-            Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0))), "ENVIO A APROBACION", Codigo_Usuario)
+            Dim aud = l.Auditar(FilasCompras.Id(IdAuditoria), "ENVIO A APROBACION", Codigo_Usuario)
             l.Ejecutar("UPDATE compras_orden_cabecera SET usuario_aprobador = @u, idbandeja = @b, aprobador_multiple = 'N', codigo_estado = '29', idauditoria = @aud WHERE idorden = @id",
                        "@u", Codigo_Usuario, "@b", b, "@aud", aud, "@id", id)
             l.Confirmar()
@@ -260,7 +262,7 @@ Public Class Compra_Orden_BL
 
     ''' <summary>Sends the order's budget to a user for approval (tray PP).</summary>
     Public Shared Function envioAprobacionPPTO(ByVal IdOrden As Object, ByVal Codigo_Usuario As String) As Boolean
-        Dim id = CInt(Val(If(IdOrden, 0)))
+        Dim id = FilasCompras.Id(IdOrden)
         Using l As New Datos.Lote()
             Dim b = l.Insertar("INSERT INTO compras_bandeja (codigo_documento, iddocumento, usuario_envio) VALUES ('PP', @id, @u)", "@id", id, "@u", Datos.Usuario())
             l.Ejecutar("INSERT INTO compras_bandeja_detalle (idbandeja, codigo_usuario, nivel, requerido) VALUES (@b, @u, 1, 'S')", "@b", b, "@u", Codigo_Usuario)
@@ -273,17 +275,17 @@ Public Class Compra_Orden_BL
     ''' <summary>Sends the document to the approvers chosen (table with codigo_usuario, requerido, nivel) under the rule
     ''' Idaprobacion: a new tray with one row per approver.</summary>
     Public Shared Function envioAprobacionMultiple(ByVal Codigo_Documento As String, ByVal IdOrden As Object, ByVal IdAprobacion As Object, ByVal IdAuditoria As Object, ByVal Usuarios As DataTable) As Boolean
-        Dim id = CInt(Val(If(IdOrden, 0)))
+        Dim id = FilasCompras.Id(IdOrden)
         If Usuarios Is Nothing OrElse Usuarios.Rows.Count = 0 Then Return False
         Using l As New Datos.Lote()
             Dim b = l.Insertar("INSERT INTO compras_bandeja (codigo_documento, iddocumento, idaprobacion, usuario_envio) VALUES (@d, @id, @a, @u)",
-                               "@d", Codigo_Documento, "@id", id, "@a", CInt(Val(If(IdAprobacion, 0))), "@u", Datos.Usuario())
+                               "@d", Codigo_Documento, "@id", id, "@a", FilasCompras.Id(IdAprobacion), "@u", Datos.Usuario())
             For Each r As DataRow In Usuarios.Rows
                 l.Ejecutar("INSERT INTO compras_bandeja_detalle (idbandeja, codigo_usuario, nivel, requerido) VALUES (@b, @u, @n, @r)", "@b", b, "@u", r("codigo_usuario"),
                            "@n", If(Usuarios.Columns.Contains("nivel"), CInt(Val(r("nivel").ToString())), 1),
                            "@r", If(Usuarios.Columns.Contains("requerido") AndAlso Not IsDBNull(r("requerido")), Left(CStr(r("requerido")), 1), "S"))
             Next
-            Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0))), "ENVIO A APROBACION MULTIPLE")
+            Dim aud = l.Auditar(FilasCompras.Id(IdAuditoria), "ENVIO A APROBACION MULTIPLE")
             If Codigo_Documento = "013" OrElse Codigo_Documento = "023" Then
                 l.Ejecutar("UPDATE compras_orden_cabecera SET idbandeja = @b, aprobador_multiple = 'S', idauditoria = @aud WHERE idorden = @id", "@b", b, "@aud", aud, "@id", id)
             End If
@@ -295,13 +297,13 @@ Public Class Compra_Orden_BL
     ''' <summary>The approvers of the tray by level: who, whether required, whether and when they approved.</summary>
     Public Shared Function rutaAprobacion(ByVal IdBandeja As Object) As DataTable
         Return Datos.Tabla("SELECT d.idbandeja, d.nivel, d.codigo_usuario, u.nombre AS usuario, d.requerido, d.flag_aprobado, d.fecha_aprobacion, d.obs FROM compras_bandeja_detalle d " &
-                           "LEFT JOIN usuario u ON u.codigo_usuario = d.codigo_usuario WHERE d.idbandeja = @b ORDER BY d.nivel, d.codigo_usuario", "@b", CInt(Val(If(IdBandeja, 0))))
+                           "LEFT JOIN usuario u ON u.codigo_usuario = d.codigo_usuario WHERE d.idbandeja = @b ORDER BY d.nivel, d.codigo_usuario", "@b", FilasCompras.Id(IdBandeja))
     End Function
 
     ''' <summary>The approvers (user -> level) of the next level above Nivel that still has to approve; Nothing when none.</summary>
     Public Shared Function buscaAprobadorSuperior(ByVal IdBandeja As Object, ByVal Nivel As Object, ByVal Incluir_Aprobados As Boolean) As Hashtable
         Dim dt = Datos.Tabla("SELECT codigo_usuario, nivel FROM compras_bandeja_detalle WHERE idbandeja = @b AND nivel = (SELECT MIN(nivel) FROM compras_bandeja_detalle " &
-                             "WHERE idbandeja = @b AND nivel > @n" & If(Incluir_Aprobados, "", " AND flag_aprobado = 'N'") & ")", "@b", CInt(Val(If(IdBandeja, 0))), "@n", CInt(Val(If(Nivel, 0))))
+                             "WHERE idbandeja = @b AND nivel > @n" & If(Incluir_Aprobados, "", " AND flag_aprobado = 'N'") & ")", "@b", FilasCompras.Id(IdBandeja), "@n", FilasCompras.Id(Nivel))
         If dt.Rows.Count = 0 Then Return Nothing
         Dim h As New Hashtable
         For Each r As DataRow In dt.Rows
@@ -313,7 +315,7 @@ Public Class Compra_Orden_BL
     ''' <summary>The current user approves their step of the tray; when Requeridos is given (no level above is left) and every
     ''' required approver has approved, the order is approved.</summary>
     Public Shared Sub aprobacionPorUsuarioOC(ByVal IdBandeja As Object, ByVal IdOrden As Object, ByVal IdAuditoria As Object, ByVal Requeridos As Object)
-        Dim b = CInt(Val(If(IdBandeja, 0)))
+        Dim b = FilasCompras.Id(IdBandeja)
         Datos.Ejecutar("UPDATE compras_bandeja_detalle SET flag_aprobado = 'S', fecha_aprobacion = CURRENT_TIMESTAMP WHERE idbandeja = @b AND codigo_usuario = @u", "@b", b, "@u", Datos.Usuario())
         If Requeridos Is Nothing OrElse IsDBNull(Requeridos) Then Return
         Dim faltan = CInt(Datos.Escalar("SELECT COUNT(*) FROM compras_bandeja_detalle WHERE idbandeja = @b AND requerido = 'S' AND flag_aprobado = 'N'", "@b", b))
@@ -351,23 +353,23 @@ Public Class Compra_Orden_BL
     ''' <summary>The budget approvers the order was sent to, and whether they approved.</summary>
     Public Shared Function buscaAprobadorPPTO(ByVal IdOrden As Object) As DataTable
         Return Datos.Tabla("SELECT d.codigo_usuario, u.nombre AS usuario, d.nivel, d.flag_aprobado, d.fecha_aprobacion FROM compras_bandeja b JOIN compras_bandeja_detalle d ON d.idbandeja = b.idbandeja " &
-                           "LEFT JOIN usuario u ON u.codigo_usuario = d.codigo_usuario WHERE b.codigo_documento = 'PP' AND b.iddocumento = @id ORDER BY b.idbandeja DESC", "@id", CInt(Val(If(IdOrden, 0))))
+                           "LEFT JOIN usuario u ON u.codigo_usuario = d.codigo_usuario WHERE b.codigo_documento = 'PP' AND b.iddocumento = @id ORDER BY b.idbandeja DESC", "@id", FilasCompras.Id(IdOrden))
     End Function
 
     ''' <summary>Every line of the order taken as fully received (state 10).</summary>
     Public Shared Function atenderDetalleOC(ByVal IdOrden As Object, ByVal IdAuditoria As Object) As Boolean
-        Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "ATENCION DE ITEMS")
-        Return Datos.Ejecutar("UPDATE compras_orden_detalle SET cantidad_atendida = cantidad, codigo_estado = '10' WHERE idorden = @id", "@id", CInt(Val(If(IdOrden, 0)))) > 0
+        Datos.Auditar(FilasCompras.Id(IdAuditoria), "ATENCION DE ITEMS")
+        Return Datos.Ejecutar("UPDATE compras_orden_detalle SET cantidad_atendida = cantidad, codigo_estado = '10' WHERE idorden = @id", "@id", FilasCompras.Id(IdOrden)) > 0
     End Function
 
     Public Shared Function glosaCerrado(ByVal IdOrden As Object, ByVal Referencia As String) As Boolean
-        Return Datos.Ejecutar("UPDATE compras_orden_cabecera SET obs_cerrado = @r WHERE idorden = @id", "@r", Referencia, "@id", CInt(Val(If(IdOrden, 0)))) > 0
+        Return Datos.Ejecutar("UPDATE compras_orden_cabecera SET obs_cerrado = @r WHERE idorden = @id", "@r", Referencia, "@id", FilasCompras.Id(IdOrden)) > 0
     End Function
 
     ''' <summary>One line of the order settled (state 40).</summary>
     Public Shared Function liquidarItem(ByVal IdOrden As Object, ByVal IdAuditoria As Object, ByVal Codigo_Producto As Object, ByVal Glosa As String) As Boolean
-        Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "LIQUIDACION DE ITEM", Glosa)
-        Return Datos.Ejecutar("UPDATE compras_orden_detalle SET codigo_estado = '40' WHERE idorden = @id AND codigo_producto = @p", "@id", CInt(Val(If(IdOrden, 0))), "@p", CStr(Codigo_Producto)) > 0
+        Datos.Auditar(FilasCompras.Id(IdAuditoria), "LIQUIDACION DE ITEM", Glosa)
+        Return Datos.Ejecutar("UPDATE compras_orden_detalle SET codigo_estado = '40' WHERE idorden = @id AND codigo_producto = @p", "@id", FilasCompras.Id(IdOrden), "@p", CStr(Codigo_Producto)) > 0
     End Function
 
     ''' <summary>Quick edit from the tray: the delivery date, and the order taken out of the interface when flag is S.</summary>
@@ -392,7 +394,7 @@ Public Class Compra_Orden_BL
     End Function
 
     Public Shared Function traerAvances(ByVal IdOrden As Object) As DataTable
-        Return Datos.Tabla("SELECT idavance, idorden, fecha, porcentaje, importe_total, obs, usuario FROM compras_orden_avance WHERE idorden = @id ORDER BY fecha", "@id", CInt(Val(If(IdOrden, 0))))
+        Return Datos.Tabla("SELECT idavance, idorden, fecha, porcentaje, importe_total, obs, usuario FROM compras_orden_avance WHERE idorden = @id ORDER BY fecha", "@id", FilasCompras.Id(IdOrden))
     End Function
 
     ''' <summary>The stock of a product: its kardex movements (header kardex k, lines detalle_kardex d), exits (S) subtracting.</summary>
@@ -401,16 +403,16 @@ Public Class Compra_Orden_BL
     ''' <summary>Stock of the product in the warehouse at today's date (kardex: entries less exits).</summary>
     Public Shared Function Get_Stock_Fecha(ByVal Codigo_Producto As Object, ByVal IdAlmacen As Object, ByVal IdEmpresa As Object) As Integer
         Return CInt(Val(If(Datos.Escalar("SELECT " & Stock & " WHERE d.codigo_producto = @p AND k.idalmacen = @a AND k.codigo_estado <> '05' AND k.fecha <= CURRENT_TIMESTAMP",
-                                         "@p", CStr(Codigo_Producto), "@a", CInt(Val(If(IdAlmacen, 0)))), 0).ToString()))
+                                         "@p", CStr(Codigo_Producto), "@a", FilasCompras.Id(IdAlmacen)), 0).ToString()))
     End Function
 
     Public Shared Function Listar_compras_orden_detalle_dist_unidades(ByVal IdOrden As Object, ByVal Codigo_Producto As Object) As DataTable
         Return Datos.Tabla("SELECT idorden, codigo_producto, secuencia, idempresa, codigo_marca, idcategoria, idlinea, cantidad, porcentaje, responsable FROM compras_orden_detalle_dist_unidades " &
-                           "WHERE idorden = @id AND codigo_producto = @p ORDER BY secuencia", "@id", CInt(Val(If(IdOrden, 0))), "@p", CStr(Codigo_Producto))
+                           "WHERE idorden = @id AND codigo_producto = @p ORDER BY secuencia", "@id", FilasCompras.Id(IdOrden), "@p", CStr(Codigo_Producto))
     End Function
 
     Public Shared Function Eliminar_Compras_Orden_Detalle_Dist_Unidades(ByVal IdOrden As Object, ByVal Codigo_Producto As Object) As Boolean
-        Datos.Ejecutar("DELETE FROM compras_orden_detalle_dist_unidades WHERE idorden = @id AND codigo_producto = @p", "@id", CInt(Val(If(IdOrden, 0))), "@p", CStr(Codigo_Producto))
+        Datos.Ejecutar("DELETE FROM compras_orden_detalle_dist_unidades WHERE idorden = @id AND codigo_producto = @p", "@id", FilasCompras.Id(IdOrden), "@p", CStr(Codigo_Producto))
         Return True
     End Function
 
@@ -422,7 +424,7 @@ Public Class Compra_Orden_BL
     ''' <summary>The orders that carry the request's product.</summary>
     Public Shared Function listaCabeceraPorSC(ByVal IdSolicitud As Object, ByVal Codigo_Producto As Object) As DataTable
         Return Datos.Tabla(Lista & " AND a.idorden IN (SELECT x.idorden FROM compras_orden_detalle x WHERE x.idsolicitud = @s AND x.codigo_producto = @p) ORDER BY a.fecha_emision",
-                           "@s", CInt(Val(If(IdSolicitud, 0))), "@p", CStr(Codigo_Producto))
+                           "@s", FilasCompras.Id(IdSolicitud), "@p", CStr(Codigo_Producto))
     End Function
 
     ''' <summary>Order lines whose product code or description holds the text (TipoFiltro 1 code, else description), of the
@@ -438,14 +440,14 @@ Public Class Compra_Orden_BL
 
     ''' <summary>The supplier's bank accounts in the order's currency (none: the order can't be approved).</summary>
     Public Shared Function ObtenerProveedor(ByVal IdPersona As Object, ByVal Codigo_Moneda As Object) As DataTable
-        Return Datos.Tabla("SELECT c.* FROM persona_cuenta_banco c WHERE c.idpersona = @p AND c.codigo_moneda = @m", "@p", CInt(Val(If(IdPersona, 0))), "@m", CStr(If(Codigo_Moneda, "")))
+        Return Datos.Tabla("SELECT c.* FROM persona_cuenta_banco c WHERE c.idpersona = @p AND c.codigo_moneda = @m", "@p", FilasCompras.Id(IdPersona), "@m", CStr(If(Codigo_Moneda, "")))
     End Function
 
     ''' <summary>What the receptions of the order cost, in soles and dollars.</summary>
     Public Shared Function ObtenerCostoRecepcionadoSolesyDolaresPorOC(ByVal IdOrden As Object) As DataTable
         Return Datos.Tabla("SELECT d.idorden, SUM(d.importe_soles) AS total_soles_recepcionado, SUM(d.importe_dolares) AS total_dolares_recepcionado " &
                            "FROM documentos_recepcion_detalle d JOIN documentos_recepcion_cabecera c ON c.codigo_recepcion = d.codigo_recepcion " &
-                           "WHERE d.idorden = @id AND COALESCE(c.flag_anulado, 'N') = 'N' GROUP BY d.idorden", "@id", CInt(Val(If(IdOrden, 0))))
+                           "WHERE d.idorden = @id AND COALESCE(c.flag_anulado, 'N') = 'N' GROUP BY d.idorden", "@id", FilasCompras.Id(IdOrden))
     End Function
 
     ''' <summary>Request lines against the order lines made from them, for requests of the period.</summary>
@@ -455,7 +457,7 @@ Public Class Compra_Orden_BL
                            "od.cantidad_atendida AS cantidad_recibida, DATEDIFF(day, s.fecha_solicitud, o.fecha_emision) AS dias_proceso FROM compras_solicitud_cabecera s " &
                            "JOIN compras_solicitud_detalle sd ON sd.idsolicitud = s.idsolicitud LEFT JOIN compras_orden_detalle od ON od.idsolicitud = sd.idsolicitud AND od.codigo_producto = sd.codigo_producto " &
                            "LEFT JOIN compras_orden_cabecera o ON o.idorden = od.idorden AND o.codigo_estado <> '05' WHERE s.codigo_estado <> '05'" & Fechas("s.fecha_solicitud", FechaIni, FechaFin) &
-                           " ORDER BY s.idsolicitud, sd.codigo_producto", "@ini", FechaIni, "@fin", FechaFin)
+                           " ORDER BY s.idsolicitud, sd.codigo_producto", "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
     ''' <summary>Purchases of the period per supplier (0 all) and currency: orders, amounts in soles and dollars.</summary>
@@ -463,13 +465,13 @@ Public Class Compra_Orden_BL
         Return Datos.Tabla("SELECT o.idpersona, o.persona, o.codigo_moneda, o.mon, COUNT(*) AS ordenes, SUM(o.importe_total) AS importe_total, SUM(o.importe_soles) AS importe_soles, " &
                            "SUM(o.importe_dolares) AS importe_dolares FROM (" & Lista & Fechas("a.fecha_emision", FechaIni, FechaFin) &
                            " AND a.codigo_estado <> '05' AND (@p = 0 OR a.idpersona = @p)) o GROUP BY o.idpersona, o.persona, o.codigo_moneda, o.mon ORDER BY o.persona",
-                           "@p", IdProveedor, "@ini", FechaIni, "@fin", FechaFin)
+                           "@p", IdProveedor, "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
-    ''' <summary>The accounting accounts purchases may be charged to (cuenta, descripcion).</summary>
+    ''' <summary>The last-level accounts of the latest chart of accounts, that purchases are charged to (cuenta, descripcion).</summary>
     Public Shared Function listaCuentas() As DataTable
-        Return Datos.Tabla("SELECT p.cuenta, p.descripcion, p.cuenta || ' - ' || p.descripcion AS cuenta_descripcion FROM plan_contable p WHERE p.anio = (SELECT MAX(x.anio) FROM plan_contable x) " &
-                           "AND COALESCE(p.flag_movimiento, 'S') = 'S' ORDER BY p.cuenta")
+        Return Datos.Tabla("SELECT p.cuenta, p.descripcion, p.cuenta || ' - ' || p.descripcion AS cuenta_descripcion FROM plan_contable p " &
+                           "WHERE p.idplancontable = (SELECT MAX(x.idplancontable) FROM plan_contable x) AND COALESCE(p.flag_ultimonivel, 'S') = 'S' ORDER BY p.cuenta")
     End Function
 
     ''' <summary>Cost-distribution factors (IDFACTOR, FACTOR), in a fixed order.</summary>
@@ -482,15 +484,16 @@ Public Class Compra_Orden_BL
         Return Datos.Tabla("SELECT centro_costo AS CENTRO_COSTO, descripcion AS DESCRIPCION FROM compras_centro_costo_grupo ORDER BY centro_costo")
     End Function
 
-    ''' <summary>Cost centres with their share under the factor.</summary>
+    ''' <summary>The cost centres the factor spreads over, with their weight and branch (CENTRO_COSTO, DESCRIPCION, PESO, SUCURSAL, IDSUCURSAL, IDFACTOR).</summary>
     Public Shared Function ListarCentroCosto(ByVal IdFactor As Integer) As DataTable
-        Return Datos.Tabla("SELECT f.idfactor, f.centro_costo, f.descripcion, f.grupo, f.porcentaje, CAST(1 AS boolean) AS seleccionado FROM compras_factor_centro_costo f " &
-                           "WHERE f.idfactor = @f ORDER BY f.centro_costo", "@f", IdFactor)
+        Return Datos.Tabla("SELECT f.centro_costo AS CENTRO_COSTO, f.descripcion AS DESCRIPCION, f.peso AS PESO, s.sucursal AS SUCURSAL, f.idsucursal AS IDSUCURSAL, f.idfactor AS IDFACTOR " &
+                           "FROM compras_factor_centro_costo f LEFT JOIN m_sucursales s ON s.idsucursal = f.idsucursal WHERE f.idfactor = @f ORDER BY f.centro_costo", "@f", IdFactor)
     End Function
 
+    ''' <summary>The factor's cost centres of one group (IDCC, CENTRO_COSTO, DESCRIPCION, PESO, SUCURSAL).</summary>
     Public Shared Function ListarCentroCostoPorGrupo(ByVal IdFactor As Integer, ByVal Grupo As Integer) As DataTable
-        Return Datos.Tabla("SELECT f.idfactor, f.centro_costo, f.descripcion, f.grupo, f.porcentaje, CAST(1 AS boolean) AS seleccionado FROM compras_factor_centro_costo f " &
-                           "WHERE f.idfactor = @f AND f.grupo = @g ORDER BY f.centro_costo", "@f", IdFactor, "@g", CStr(Grupo))
+        Return Datos.Tabla("SELECT f.idcc AS IDCC, f.centro_costo AS CENTRO_COSTO, f.descripcion AS DESCRIPCION, f.peso AS PESO, s.sucursal AS SUCURSAL FROM compras_factor_centro_costo f " &
+                           "LEFT JOIN m_sucursales s ON s.idsucursal = f.idsucursal WHERE f.idfactor = @f AND f.grupo = @g ORDER BY f.centro_costo", "@f", IdFactor, "@g", CStr(Grupo))
     End Function
 
     ''' <summary>", " and the given SET text (the screens send it with or without commas around), or "" when none.</summary>
@@ -507,6 +510,12 @@ Public Class Compra_Orden_BL
         Return s
     End Function
 
+    ''' <summary>The date given (a Date or its text in the machine's culture, as the screens' editors give it); Nothing when none.</summary>
+    Friend Shared Function Fecha(ByVal Valor As Object) As Object
+        If Not Dada(Valor) Then Return Nothing
+        Return CDate(Valor)
+    End Function
+
     Friend Shared Function Dada(ByVal Fecha As Object) As Boolean
         Return Fecha IsNot Nothing AndAlso Not IsDBNull(Fecha) AndAlso IsDate(Fecha) AndAlso CDate(Fecha).Year > 1900
     End Function
@@ -514,9 +523,9 @@ Public Class Compra_Orden_BL
     ' An UPDATE with @id and @aud, after a movement Glosa in the record's audit trail.
     Private Shared Function Estado(ByVal Sql As String, ByVal Id As Object, ByVal IdAuditoria As Object, ByVal Glosa As String, ParamArray Mas() As Object) As Boolean
         Using l As New Datos.Lote()
-            Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0).ToString())), Left(If(Glosa, "MODIFICACION"), 50), Glosa)
+            Dim aud = l.Auditar(FilasCompras.Id(IdAuditoria), Left(If(Glosa, "MODIFICACION"), 50), Glosa)
             Dim p As New List(Of Object)(Mas)
-            p.AddRange(New Object() {"@id", CInt(Val(If(Id, 0).ToString())), "@aud", aud})
+            p.AddRange(New Object() {"@id", FilasCompras.Id(Id), "@aud", aud})
             If l.Ejecutar(Sql, p.ToArray()) = 0 Then Return False
             l.Confirmar()
         End Using

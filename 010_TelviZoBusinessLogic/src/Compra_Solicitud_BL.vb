@@ -27,17 +27,18 @@ Public Class Compra_Solicitud_BL
         "(SELECT SUM(x.cantidad) FROM compras_orden_detalle x JOIN compras_orden_cabecera y ON y.idorden = x.idorden WHERE x.idsolicitud = b.idsolicitud AND x.codigo_producto = b.codigo_producto AND y.codigo_estado <> '05') AS cantidad_oc_solicitada, " &
         "(SELECT MAX(x.idorden) FROM compras_orden_detalle x WHERE x.idsolicitud = b.idsolicitud AND x.codigo_producto = b.codigo_producto) AS idorden, " &
         "a.numero_solicitud, a.numero_solicitud AS numero_solicitud_doc, a.idauditoria, a.idauditoria AS idauditoria_solicitud, a.area_trabajo, a.titulo_uso, a.fecha_solicitud, a.idproyecto, " &
-        "a.usuario_creacion AS user_creacion FROM compras_solicitud_detalle b JOIN compras_solicitud_cabecera a ON a.idsolicitud = b.idsolicitud " &
+        "a.usuario_creacion AS user_creacion, al.abreviado, pr.codigo_barras FROM compras_solicitud_detalle b JOIN compras_solicitud_cabecera a ON a.idsolicitud = b.idsolicitud " &
+        "LEFT JOIN almacen al ON al.idalmacen = b.idalmacen LEFT JOIN producto pr ON pr.codigo_producto = b.codigo_producto " &
         "LEFT JOIN estado e ON e.codigo_estado = b.codigo_estado"
 
     ''' <summary>Requests made between the dates (none given: all) that meet the given filter over a.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla(Lista & Compra_Orden_BL.Fechas("a.fecha_solicitud", FechaIni, FechaFin) & Datos.Filtro(Filtro) & " ORDER BY a.fecha_solicitud DESC, a.idsolicitud DESC",
-                           "@ini", FechaIni, "@fin", FechaFin)
+                           "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
     Public Shared Function Listar_Todos_Detalles(ByVal IdSolicitud As Object) As DataTable
-        Return Datos.Tabla(Detalle & " WHERE b.idsolicitud = @id ORDER BY b.codigo_producto", "@id", CInt(Val(If(IdSolicitud, 0))))
+        Return Datos.Tabla(Detalle & " WHERE b.idsolicitud = @id ORDER BY b.codigo_producto", "@id", FilasCompras.Id(IdSolicitud))
     End Function
 
     ''' <summary>Lines of approved, received requests still to be bought (for direct purchase and the registered list).</summary>
@@ -68,7 +69,7 @@ Public Class Compra_Solicitud_BL
     Public Shared Function Listar_Todos_Detalles_Distribuciones(ByVal IdSolicitud As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT z.idsolicitud, z.codigo_producto, z.secuencia, z.partida, z.idalmacen, z.cantidad_solicitada, z.centro_costo, z.idproyecto, z.fecha_entrega, " &
                            "z.idcentrogestion, z.porcentaje, z.importe FROM compras_solicitud_detalle_distribucion z WHERE z.idsolicitud = @id" & Datos.Filtro(Filtro) &
-                           " ORDER BY z.codigo_producto, z.secuencia", "@id", CInt(Val(If(IdSolicitud, 0))))
+                           " ORDER BY z.codigo_producto, z.secuencia", "@id", FilasCompras.Id(IdSolicitud))
     End Function
 
     Public Shared Function Listar_Todos_Detalles_Distribuciones_centrocosto(ByVal IdSolicitud As Object) As DataTable
@@ -81,7 +82,7 @@ Public Class Compra_Solicitud_BL
 
     ''' <summary>The request with its lines and their distributions; an empty entity when none.</summary>
     Public Shared Function Obtener_Cabecera(ByVal IdSolicitud As Object) As Compra_Solicitud_BE
-        Dim BE = Datos.Obtener(Of Compra_Solicitud_BE)("SELECT * FROM compras_solicitud_cabecera WHERE idsolicitud = @id", "@id", CInt(Val(If(IdSolicitud, 0))))
+        Dim BE = Datos.Obtener(Of Compra_Solicitud_BE)("SELECT * FROM compras_solicitud_cabecera WHERE idsolicitud = @id", "@id", FilasCompras.Id(IdSolicitud))
         If BE Is Nothing Then Return New Compra_Solicitud_BE
         Dim dist = Listar_Todos_Detalles_Distribuciones(BE.IdSolicitud, "")
         BE.Detalles = New List(Of Compra_Solicitud_BE.DetalleBE)
@@ -172,7 +173,7 @@ Public Class Compra_Solicitud_BL
 
     ''' <summary>Sends the request to an approver (the request waits for them).</summary>
     Public Shared Sub envioAprobacion(ByVal IdSolicitud As Object, ByVal Codigo_Usuario As String)
-        Dim id = CInt(Val(If(IdSolicitud, 0)))
+        Dim id = FilasCompras.Id(IdSolicitud)
         Using l As New Datos.Lote()
             Dim b = l.Insertar("INSERT INTO compras_bandeja (codigo_documento, iddocumento, usuario_envio) VALUES ('014', @id, @u)", "@id", id, "@u", Datos.Usuario())
             l.Ejecutar("INSERT INTO compras_bandeja_detalle (idbandeja, codigo_usuario, nivel, requerido) VALUES (@b, @u, 1, 'S')", "@b", b, "@u", Codigo_Usuario)
@@ -195,14 +196,14 @@ Public Class Compra_Solicitud_BL
 
     Public Shared Function aprobarSC(ByVal IdSolicitud As Object, ByVal IdAuditoria As Object) As Boolean
         If Not Aprueba(IdSolicitud, IdAuditoria, "APROBADO DESDE LA BANDEJA") Then Return False
-        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '25' WHERE codigo_documento = '014' AND iddocumento = @id AND codigo_estado = '03'", "@id", CInt(Val(If(IdSolicitud, 0))))
+        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '25' WHERE codigo_documento = '014' AND iddocumento = @id AND codigo_estado = '03'", "@id", FilasCompras.Id(IdSolicitud))
         Return True
     End Function
 
     ''' <summary>Rejected by the approver: not approved, rejected with the reason, back to 03.</summary>
     Public Shared Function desaprobarSC(ByVal IdSolicitud As Object, ByVal IdAuditoria As Object, ByVal Observacion As String) As Boolean
         If Not Estado(IdSolicitud, IdAuditoria, "DESAPROBACION", "flag_aprobado = 'N', flag_rechazado = 'S', flag_enviado = 'N', obs_rechazado = @obs, codigo_estado = '03'", Nothing, "@obs", Observacion) Then Return False
-        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '30' WHERE codigo_documento = '014' AND iddocumento = @id AND codigo_estado = '03'", "@id", CInt(Val(If(IdSolicitud, 0))))
+        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '30' WHERE codigo_documento = '014' AND iddocumento = @id AND codigo_estado = '03'", "@id", FilasCompras.Id(IdSolicitud))
         Return True
     End Function
 
@@ -233,7 +234,7 @@ Public Class Compra_Solicitud_BL
 
     ''' <summary>The request and all its lines attended (state 10).</summary>
     Public Shared Function atiendeSC(ByVal IdSolicitud As Object, ByVal Glosa As String) As Boolean
-        Dim aud = Datos.Escalar("SELECT idauditoria FROM compras_solicitud_cabecera WHERE idsolicitud = @id", "@id", CInt(Val(If(IdSolicitud, 0))))
+        Dim aud = Datos.Escalar("SELECT idauditoria FROM compras_solicitud_cabecera WHERE idsolicitud = @id", "@id", FilasCompras.Id(IdSolicitud))
         Return Estado(IdSolicitud, aud, Glosa, "codigo_estado = '10'", "UPDATE compras_solicitud_detalle SET codigo_estado = '10' WHERE idsolicitud = @id AND codigo_estado <> '05'")
     End Function
 
@@ -266,11 +267,11 @@ Public Class Compra_Solicitud_BL
     Public Shared Function actualizaEstadoSC(ByVal IdSolicitud As Object) As Boolean
         Return Datos.Ejecutar("UPDATE compras_solicitud_cabecera SET codigo_estado = CASE WHEN NOT EXISTS (SELECT 1 FROM compras_solicitud_detalle d WHERE d.idsolicitud = @id " &
                               "AND d.codigo_estado NOT IN ('36', '10', '40', '05')) THEN '36' ELSE '29' END WHERE idsolicitud = @id AND codigo_estado NOT IN ('05', '10')",
-                              "@id", CInt(Val(If(IdSolicitud, 0)))) > 0
+                              "@id", FilasCompras.Id(IdSolicitud)) > 0
     End Function
 
     Private Shared Function Item(ByVal IdSolicitud As Object, ByVal Codigo_Producto As Object, ByVal Glosa As String, ByVal Codigo_Estado As String) As Boolean
-        Dim id = CInt(Val(If(IdSolicitud, 0)))
+        Dim id = FilasCompras.Id(IdSolicitud)
         Dim aud = CInt(Val(If(Datos.Escalar("SELECT idauditoria FROM compras_solicitud_cabecera WHERE idsolicitud = @id", "@id", id), 0)))
         If Datos.Ejecutar("UPDATE compras_solicitud_detalle SET codigo_estado = @e WHERE idsolicitud = @id AND codigo_producto = @p", "@e", Codigo_Estado, "@id", id, "@p", CStr(Codigo_Producto)) = 0 Then Return False
         Datos.Auditar(aud, Left(Glosa, 50), Glosa)
@@ -279,9 +280,9 @@ Public Class Compra_Solicitud_BL
 
     ' UPDATE of the header (Sets, with @id/@aud), then Sentencia (given or own SQL) in the same transaction, after a movement in the audit trail.
     Private Shared Function Estado(ByVal IdSolicitud As Object, ByVal IdAuditoria As Object, ByVal Glosa As String, ByVal Sets As String, ByVal Sentencia As String, ParamArray Mas() As Object) As Boolean
-        Dim id = CInt(Val(If(IdSolicitud, 0).ToString()))
+        Dim id = FilasCompras.Id(IdSolicitud)
         Using l As New Datos.Lote()
-            Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0).ToString())), Left(If(Glosa, "MODIFICACION").Trim(), 50), Glosa)
+            Dim aud = l.Auditar(FilasCompras.Id(IdAuditoria), Left(If(Glosa, "MODIFICACION").Trim(), 50), Glosa)
             Dim p As New List(Of Object)(Mas)
             p.AddRange(New Object() {"@id", id, "@aud", aud})
             If l.Ejecutar("UPDATE compras_solicitud_cabecera SET " & Sets & ", idauditoria = @aud WHERE idsolicitud = @id", p.ToArray()) = 0 Then Return False

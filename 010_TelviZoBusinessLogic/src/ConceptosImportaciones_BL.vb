@@ -4,7 +4,7 @@ Public Class ConceptosImportaciones_BL
     ''' <summary>The concepts registered between the dates, not annulled (idimportacion_concepto, concepto, abreviado ...).</summary>
     Public Function traerTodos(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
         Return Datos.Tabla("SELECT idimportacion_concepto, concepto, abreviado, codigo_estado, idauditoria FROM importaciones_concepto WHERE codigo_estado <> '05'" &
-                           Compra_Orden_BL.Fechas("fecha_creacion", FechaIni, FechaFin) & " ORDER BY concepto", "@ini", FechaIni, "@fin", FechaFin)
+                           Compra_Orden_BL.Fechas("fecha_creacion", FechaIni, FechaFin) & " ORDER BY concepto", "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
     Public Function traerPoriD(ByVal Id As Object) As ConceptosImportaciones_BE

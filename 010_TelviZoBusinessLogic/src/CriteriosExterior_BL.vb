@@ -5,7 +5,7 @@ Public Class CriteriosExterior_BL
     Public Function traerTodos(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT * FROM (SELECT idcriterio, criterio, observacion_default, flag_impresion, fecha_creacion, codigo_estado, idauditoria " &
                            "FROM criterios_exterior) x WHERE 1 = 1" & Compra_Orden_BL.Fechas("x.fecha_creacion", FechaIni, FechaFin) & Datos.Filtro(Filtro) & " ORDER BY x.criterio",
-                           "@ini", FechaIni, "@fin", FechaFin)
+                           "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
     Public Function traerPorID(ByVal Id As Object) As CriteriosExterior_BE

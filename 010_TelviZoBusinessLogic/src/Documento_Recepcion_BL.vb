@@ -25,13 +25,13 @@ Public Class Documento_Recepcion_BL
     ''' <summary>Receptions registered between the dates (none: all) that meet the given filter over a.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.codigo_recepcion, a.idpersona, p.persona, a.codigo_documento, b.abreviado || ' ' || a.documento AS doc, a.documento, a.fecha_emision, a.fecha_recepcion, " &
-                           "a.fecha_vencimiento, a.codigo_moneda, m.moneda, a.tipo_cambio, a.total_soles, a.total_dolares, a.neto_pagar_soles, a.neto_pagar_dolares, a.detraccion_soles, " &
+                           "a.fecha_vencimiento, a.codigo_moneda, m.moneda, m.abreviado AS mon, a.tipo_cambio, a.total_soles, a.total_dolares, a.neto_pagar_soles, a.neto_pagar_dolares, a.detraccion_soles, " &
                            "a.detraccion_dolares, a.fondo_garantia_soles, a.fondo_garantia_dolares, a.glosa, a.flag_programado, a.flag_procesado, a.flag_rechazado, a.flag_cancelado, a.flag_anulado, " &
                            "a.obs_rechazado, a.obs_procesado, b.flag_rph, b.flag_notacredito, a.codigo_programacion, a.idproyecto, a.codigo_estado, e.estado, a.idauditoria, CAST(0 AS boolean) AS ok " &
                            "FROM documentos_recepcion_cabecera a LEFT JOIN documento b ON b.codigo_documento = a.codigo_documento LEFT JOIN persona p ON p.idpersona = a.idpersona " &
                            "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1" &
                            Compra_Orden_BL.Fechas("a.fecha_recepcion", FechaIni, FechaFin) & Datos.Filtro(Filtro) & " ORDER BY a.fecha_recepcion DESC, a.codigo_recepcion DESC",
-                           "@ini", FechaIni, "@fin", FechaFin)
+                           "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
     Public Shared Function Listar_Todos_Detalles(ByVal Codigo_Recepcion As Object) As DataTable

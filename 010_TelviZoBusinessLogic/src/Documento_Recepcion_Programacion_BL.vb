@@ -13,7 +13,7 @@ Public Class Documento_Recepcion_Programacion_BL
                            "(SELECT SUM(d.neto_pagar_soles) FROM documentos_recepcion_cabecera d WHERE d.codigo_programacion = a.codigo_programacion) AS total_soles, " &
                            "(SELECT SUM(d.neto_pagar_dolares) FROM documentos_recepcion_cabecera d WHERE d.codigo_programacion = a.codigo_programacion) AS total_dolares " &
                            "FROM documento_recepcion_programacion a LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1" &
-                           Compra_Orden_BL.Fechas("a.fecha_emision", FechaIni, FechaFin) & Datos.Filtro(Filtro) & " ORDER BY a.fecha_pago DESC", "@ini", FechaIni, "@fin", FechaFin)
+                           Compra_Orden_BL.Fechas("a.fecha_emision", FechaIni, FechaFin) & Datos.Filtro(Filtro) & " ORDER BY a.fecha_pago DESC", "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
     Public Shared Function Obtener(ByVal Codigo_Programacion As Object) As Documento_Recepcion_Programacion_BE

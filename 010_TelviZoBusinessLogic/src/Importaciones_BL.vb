@@ -16,13 +16,13 @@ Public Class Importaciones_BL
     ''' <summary>Imports registered between the dates (not annulled).</summary>
     Public Function traerImportaciones(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
         Return Datos.Tabla("SELECT * FROM (" & Lista & ") x WHERE x.codigo_estado <> '05'" & Compra_Orden_BL.Fechas("x.fecha_importacion", FechaIni, FechaFin) &
-                           " ORDER BY x.fecha_importacion DESC", "@ini", FechaIni, "@fin", FechaFin)
+                           " ORDER BY x.fecha_importacion DESC", "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
     ''' <summary>Closed imports (15) registered between the dates.</summary>
     Public Function traerImportacionesCerradas(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
         Return Datos.Tabla("SELECT * FROM (" & Lista & ") x WHERE x.codigo_estado = '15'" & Compra_Orden_BL.Fechas("x.fecha_importacion", FechaIni, FechaFin) &
-                           " ORDER BY x.fecha_importacion", "@ini", FechaIni, "@fin", FechaFin)
+                           " ORDER BY x.fecha_importacion", "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
     ''' <summary>Imports that meet the given filter (over the list's columns).</summary>
@@ -56,15 +56,18 @@ Public Class Importaciones_BL
                            "ON o.idorden = c.idorden WHERE c.idimportacion = @id ORDER BY c.idorden", "@id", FilasCompras.Id(IdImportacion))
     End Function
 
-    ''' <summary>The import's lines (id 0: the empty table to fill).</summary>
+    ''' <summary>The import's lines (id 0: the empty table to fill); the screen adds and computes the unit costs and the document.</summary>
     Public Function traerDetalles(ByVal IdImportacion As Object) As DataTable
-        Return Datos.Tabla("SELECT d.*, 'OC-' || CAST(o.numero_orden AS varchar(10)) AS documento, CAST(0 AS boolean) AS ok FROM importaciones_detalle d " &
+        Return Datos.Tabla("SELECT d.idimportacion_detalle, d.idimportacion, d.idorden, o.numero_orden, d.codigo_producto, d.producto, d.codigo_unimed, d.cantidad, d.cantidad_atendida, " &
+                           "d.valor_fob, d.precio_fob_unitario, d.tipo_cambio, d.tipo_cambio_sistema, d.tipo_cambio_dolares, d.valor_fob_total_me, d.valor_fob_total_mn, d.factor_valor_fob_mn, " &
+                           "d.factor_cantidad, d.factor_fob_unitario, d.total_valorizado, d.costo_unitario_resultado, d.totalcostounitariosoles, d.totalcostounitariodolares, d.idkardex " &
+                           "FROM importaciones_detalle d " &
                            "LEFT JOIN compras_orden_cabecera o ON o.idorden = d.idorden WHERE d.idimportacion = @id ORDER BY d.idimportacion_detalle", "@id", FilasCompras.Id(IdImportacion))
     End Function
 
     ''' <summary>The expenses of the import (id 0: the empty table to fill).</summary>
     Public Function traerDetalleGastos(ByVal IdImportacion As Object) As DataTable
-        Return Datos.Tabla("SELECT g.*, c.concepto, p.persona, CAST(0 AS boolean) AS ok FROM importaciones_gastos g LEFT JOIN importaciones_concepto c ON c.idimportacion_concepto = g.idimportacion_concepto " &
+        Return Datos.Tabla("SELECT g.*, c.concepto, p.persona FROM importaciones_gastos g LEFT JOIN importaciones_concepto c ON c.idimportacion_concepto = g.idimportacion_concepto " &
                            "LEFT JOIN persona p ON p.idpersona = g.idpersona WHERE g.idimportacion = @id ORDER BY g.idgasto", "@id", FilasCompras.Id(IdImportacion))
     End Function
 

@@ -7,7 +7,7 @@ Public Class PackingList_BL
     Public Function traerPackingList(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
         Return Datos.Tabla("SELECT k.idpacking, k.idpersona, p.persona, k.idempresa, k.fecha_emision, k.glosa, k.codigo_estado, e.estado, k.idauditoria FROM compras_packing k " &
                            "LEFT JOIN persona p ON p.idpersona = k.idpersona LEFT JOIN estado e ON e.codigo_estado = k.codigo_estado WHERE k.codigo_estado <> '05'" &
-                           Compra_Orden_BL.Fechas("k.fecha_emision", FechaIni, FechaFin) & " ORDER BY k.fecha_emision DESC, k.idpacking DESC", "@ini", FechaIni, "@fin", FechaFin)
+                           Compra_Orden_BL.Fechas("k.fecha_emision", FechaIni, FechaFin) & " ORDER BY k.fecha_emision DESC, k.idpacking DESC", "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
     Public Function traerPackingListId(ByVal IdPacking As Object) As PackingList_BE

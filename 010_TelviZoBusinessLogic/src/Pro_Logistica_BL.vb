@@ -1,17 +1,37 @@
-''' <summary>Logistics processes: recalculating a warehouse's kardex (running balances per product, in date order).</summary>
+''' <summary>Logistics processes: recalculating a warehouse's kardex costs (weighted average cost per product, in date order).</summary>
 Public Class Pro_Logistica_BL
 
     ''' <summary>The products with movements in the warehouse (codigo_producto).</summary>
     Public Shared Function listaProductosParaREcalculo(ByVal IdAlmacen As Object) As DataTable
-        Return Datos.Tabla("SELECT DISTINCT d.codigo_producto FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idalmacen = @a AND k.codigo_estado <> '05' ORDER BY d.codigo_producto", "@a", FilasCompras.Id(IdAlmacen))
+        Return Datos.Tabla("SELECT DISTINCT d.codigo_producto FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idalmacen = @a AND k.codigo_estado <> '05' " &
+                           "ORDER BY d.codigo_producto", "@a", FilasCompras.Id(IdAlmacen))
     End Function
 
-    ''' <summary>Recomputes the running balance (saldo) of every kardex line of the warehouse from the year on.</summary>
+    ''' <summary>Recomputes the cost (costo_movimiento) of the warehouse's movements from the year on: entries raise the
+    ''' product's weighted average cost by their unit price, exits leave at the average cost of the moment.</summary>
     Public Shared Function Recalcular(ByVal IdAlmacen As Object, ByVal Anio As Object) As Boolean
-        Datos.Ejecutar("UPDATE detalle_kardex SET saldo = s.saldo FROM (SELECT d.idkardex, d.codigo_producto, k.fecha, SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END) " &
-                       "OVER (PARTITION BY d.codigo_producto ORDER BY k.fecha, k.idkardex) AS saldo FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
-                       "WHERE k.idalmacen = @a AND k.codigo_estado <> '05') s WHERE detalle_kardex.idkardex = s.idkardex AND detalle_kardex.codigo_producto = s.codigo_producto AND s.fecha >= @desde",
-                       "@a", FilasCompras.Id(IdAlmacen), "@desde", New Date(Math.Max(FilasCompras.Id(Anio), 1900), 1, 1))
+        Dim desde = New Date(Math.Max(FilasCompras.Id(Anio), 1900), 1, 1)
+        Using l As New Datos.Lote()
+            Dim movimientos = l.Tabla("SELECT d.idkardex, d.secuencia, d.codigo_producto, d.cantidad, d.precio_unitario, k.tipo_movimiento, k.fecha FROM kardex k " &
+                                      "JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idalmacen = @a AND k.codigo_estado <> '05' ORDER BY d.codigo_producto, k.fecha, k.idkardex, d.secuencia",
+                                      "@a", FilasCompras.Id(IdAlmacen))
+            Dim producto As String = Nothing, stock = 0D, promedio = 0D
+            For Each r As DataRow In movimientos.Rows
+                If CStr(r("codigo_producto")) <> producto Then producto = CStr(r("codigo_producto")) : stock = 0D : promedio = 0D
+                Dim cantidad = If(IsDBNull(r("cantidad")), 0D, CDec(r("cantidad")))
+                If CStr(If(IsDBNull(r("tipo_movimiento")), "", r("tipo_movimiento"))) = "S" Then
+                    stock -= cantidad
+                Else
+                    Dim precio = If(IsDBNull(r("precio_unitario")), 0D, CDec(r("precio_unitario")))
+                    promedio = If(stock + cantidad <= 0, precio, (Math.Max(stock, 0D) * promedio + cantidad * precio) / (Math.Max(stock, 0D) + cantidad))
+                    stock += cantidad
+                End If
+                If Not IsDBNull(r("fecha")) AndAlso CDate(r("fecha")) >= desde Then
+                    l.Ejecutar("UPDATE detalle_kardex SET costo_movimiento = @c WHERE idkardex = @k AND secuencia = @s", "@c", Math.Round(promedio, 6), "@k", r("idkardex"), "@s", r("secuencia"))
+                End If
+            Next
+            l.Confirmar()
+        End Using
         Return True
     End Function
 

@@ -7,7 +7,7 @@ using SqlServerStandIn;
 
 int port = 1433;
 string pg = Environment.GetEnvironmentVariable("STANDIN_PG")
-    ?? "Host=127.0.0.1;Port=5432;Username=telvizo;Password=telvizo;Database=telvizo;Maximum Pool Size=280";
+    ?? "Host=127.0.0.1;Port=5432;Username=telvizo;Password=telvizo;Database=telvizo;Maximum Pool Size=280;Include Error Detail=true";
 string db = null;
 for (int i = 0; i + 1 < args.Length; i += 2)
 {

@@ -154,8 +154,9 @@ static class ResultSet
     enum C { I2, I4, I8, Bit, Dec, F4, F8, DT, Date, Str, StrMax, Bin, Guid }
 
     /// <summary>Buffers the current result set, writes it, and returns its row count.</summary>
-    public static long Write(NpgsqlDataReader r, CaseMap names, TdsWriter w)
+    public static long Write(NpgsqlDataReader r, CaseMap names, TdsWriter output)
     {
+        var w = new TdsWriter(); // the whole result set, added to the output only when complete
         int n = r.FieldCount;
         var schema = r.GetColumnSchema();
         var rows = new List<object[]>();
@@ -164,7 +165,13 @@ static class ResultSet
             var row = new object[n];
             for (int i = 0; i < n; i++)
             {
-                try { row[i] = r.IsDBNull(i) ? null : r.GetValue(i); }
+                try
+                {
+                    row[i] = r.IsDBNull(i) ? null : r.GetValue(i);
+                    if (row[i] is DateOnly date) row[i] = date.ToDateTime(TimeOnly.MinValue);
+                    else if (row[i] is TimeOnly time) row[i] = time.ToTimeSpan();
+                }
+                catch (OverflowException) { row[i] = Numeric(r.GetStream(i)); } // more digits than decimal holds
                 catch (InvalidCastException) { row[i] = r.GetFieldValue<string>(i); }
             }
             rows.Add(row);
@@ -182,9 +189,12 @@ static class ResultSet
             if (kinds[i] == C.Str && rows.Any(x => x[i] != null && x[i].ToString().Length > 4000)) kinds[i] = C.StrMax;
             if (kinds[i] == C.Dec)
             {
-                int s = schema[i].NumericScale ?? rows.Where(x => x[i] != null).Select(x => (int)((decimal)x[i]).Scale).DefaultIfEmpty(0).Max();
-                int p = schema[i].NumericPrecision ?? 38;
-                scale[i] = (byte)Math.Min(s, 38); prec[i] = (byte)Math.Max(p, scale[i]);
+                var values = rows.Where(x => x[i] != null).Select(x => (decimal)x[i]).ToList();
+                int s = schema[i].NumericScale ?? values.Select(x => (int)x.Scale).DefaultIfEmpty(0).Max();
+                int digits = values.Select(x => Math.Truncate(Math.Abs(x)).ToString(System.Globalization.CultureInfo.InvariantCulture).Length).DefaultIfEmpty(1).Max();
+                // What System.Decimal holds on the client: 28 digits in all.
+                scale[i] = (byte)Math.Max(0, Math.Min(s, 28 - digits));
+                prec[i] = (byte)Math.Min(38, Math.Max(schema[i].NumericPrecision ?? 38, digits + scale[i]));
             }
         }
         // COLMETADATA
@@ -215,7 +225,33 @@ static class ResultSet
             w.Byte(0xD1);
             for (int i = 0; i < n; i++) Value(w, kinds[i], prec[i], scale[i], row[i]);
         }
+        output.Bytes(w.ToArray());
         return rows.Count;
+    }
+
+    /// <summary>A PostgreSQL numeric (binary form: base-10000 digits) rounded to what decimal holds.</summary>
+    static decimal Numeric(Stream s)
+    {
+        var b = new BinaryReader(s);
+        short Next() => (short)(b.ReadByte() << 8 | b.ReadByte());
+        int count = Next(), weight = Next(), sign = (ushort)Next(); Next();
+        var digits = new short[count];
+        for (int k = 0; k < count; k++) digits[k] = Next();
+        var text = new StringBuilder();
+        if (weight < 0)
+        {
+            text.Append("0.").Append('0', 4 * (-weight - 1));
+            foreach (var g in digits) text.Append(g.ToString("0000"));
+        }
+        else
+            for (int k = 0; k < count || k <= weight; k++)
+            {
+                if (k == weight + 1) text.Append('.');
+                text.Append((k < count ? digits[k] : 0).ToString("0000"));
+            }
+        // decimal.Parse rounds the digits that do not fit.
+        decimal d = decimal.Parse(text.ToString(), System.Globalization.CultureInfo.InvariantCulture);
+        return sign == 0x4000 ? -d : d;
     }
 
     static readonly DateTime Base1900 = new(1900, 1, 1);
@@ -242,8 +278,8 @@ static class ResultSet
             case C.F8: w.Byte(8); w.Long(BitConverter.DoubleToInt64Bits((double)v)); break;
             case C.Dec:
                 {
-                    var d = new SqlDecimal((decimal)v);
-                    d = SqlDecimal.ConvertToPrecScale(d, 38, scale);
+                    var d = new SqlDecimal(Math.Round((decimal)v, scale));
+                    d = SqlDecimal.ConvertToPrecScale(d, prec, scale);
                     w.Byte(17); w.Byte(d.IsPositive ? (byte)1 : (byte)0);
                     foreach (int part in d.Data) w.Int(part);
                     break;

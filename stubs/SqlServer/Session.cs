@@ -300,7 +300,7 @@ sealed class Session
             Console.Error.WriteLine($"[{DateTime.Now:HH:mm:ss}] {pe.SqlState} {pe.MessageText}{(pe.Where != null ? " (" + pe.Where + ")" : "")}\n  in: {lastSql}");
         }
         else if (e is SqlError se) number = se.Number;
-        else Console.Error.WriteLine($"[{DateTime.Now:HH:mm:ss}] {e}");
+        else Console.Error.WriteLine($"[{DateTime.Now:HH:mm:ss}] {e}\n  in: {lastSql}");
         w.Message(true, number, 1, 16, text);
     }
 
@@ -353,7 +353,9 @@ sealed class Session
     object Scalar(List<Tok> tokens, Dictionary<string, object> args)
     {
         using var cmd = Command(tokens, args);
-        return cmd.ExecuteScalar() ?? DBNull.Value;
+        object result = null;
+        Retrying(cmd, () => result = cmd.ExecuteScalar());
+        return result ?? DBNull.Value;
     }
 
     NpgsqlCommand Command(List<Tok> tokens, Dictionary<string, object> args)
@@ -393,6 +395,7 @@ sealed class Session
             case bool b: p.NpgsqlDbType = NpgsqlDbType.Unknown; p.Value = b ? "1" : "0"; break;
             case DateTime d: p.NpgsqlDbType = NpgsqlDbType.Unknown; p.Value = d.ToString("yyyy-MM-dd HH:mm:ss.FFFFFFF", CultureInfo.InvariantCulture); break;
             case IFormattable f: p.NpgsqlDbType = NpgsqlDbType.Unknown; p.Value = f.ToString(null, CultureInfo.InvariantCulture); break;
+            case "" when typed: p.NpgsqlDbType = NpgsqlDbType.Text; p.Value = ""; break; // (@x = '' OR col = @x): text, '' is 0 as a number
             default: p.NpgsqlDbType = NpgsqlDbType.Unknown; p.Value = v.ToString(); break;
         }
         return p;
@@ -404,7 +407,34 @@ sealed class Session
         var caseMap = new CaseMap(s.Tokens);
         string first = s.Tokens.FirstOrDefault(t => t.Kind == K.Word)?.Upper;
         int curCmd = first switch { "INSERT" => 0xC3, "DELETE" => 0xC4, "UPDATE" => 0xC5, "SELECT" or "WITH" => 0xC1, _ => 0xC6 };
-        ReadResults(cmd, caseMap, w, rpc, curCmd);
+        Retrying(cmd, () => ReadResults(cmd, caseMap, w, rpc, curCmd));
+    }
+
+    /// <summary>Runs a statement; when PostgreSQL cannot settle the type of an untyped text
+    /// parameter used in two places (42P08), gives it one (a whole number as int, else text) and
+    /// runs it again, inside a savepoint when a transaction is open.</summary>
+    void Retrying(NpgsqlCommand cmd, Action run)
+    {
+        bool guard = tx != null && cmd.Parameters.Any(p => p.NpgsqlDbType == NpgsqlDbType.Unknown && p.Value is string);
+        for (int attempt = 0; ; attempt++)
+        {
+            try
+            {
+                if (guard) Run("SAVEPOINT standin_stmt");
+                run();
+                if (guard) Run("RELEASE SAVEPOINT standin_stmt");
+                return;
+            }
+            catch (PostgresException e) when (e.SqlState == "42P08" && attempt < cmd.Parameters.Count
+                && System.Text.RegularExpressions.Regex.Match(e.MessageText, @"\$(\d+)") is { Success: true } m
+                && int.Parse(m.Groups[1].Value) - 1 is int k && k < cmd.Parameters.Count && cmd.Parameters[k].Value is string text)
+            {
+                if (guard) Run("ROLLBACK TO SAVEPOINT standin_stmt");
+                var p = cmd.Parameters[k];
+                if (int.TryParse(text, out int n) && n.ToString() == text) { p.NpgsqlDbType = NpgsqlDbType.Integer; p.Value = n; }
+                else p.NpgsqlDbType = NpgsqlDbType.Text;
+            }
+        }
     }
 
     void ReadResults(NpgsqlCommand cmd, CaseMap caseMap, TdsWriter w, bool rpc, int curCmd)

@@ -15,10 +15,10 @@ Public Class ImportacionTests
         c("idorden") = orden : c("porcentaje") = 100
         TBCompras.Rows.Add(c)
         Dim d = TBDet.NewRow()
-        d("idorden") = orden : d("codigo_producto") = "X1" : d("cantidad") = 10 : d("valor_fob") = 100 : d("total_valorizado") = 130 : d("ok") = False
+        d("idorden") = orden : d("codigo_producto") = "X1" : d("cantidad") = 10 : d("valor_fob") = 100 : d("total_valorizado") = 130
         TBDet.Rows.Add(d)
         Dim g = TBGastos.NewRow()
-        g("idimportacion_concepto") = 1 : g("importe_total_mn") = 30 : g("codigo_estado") = "01" : g("ok") = False
+        g("idimportacion_concepto") = 1 : g("importe_total_mn") = 30 : g("codigo_estado") = "01"
         TBGastos.Rows.Add(g)
         Dim BE As New Importaciones_BE With {.glosa = "IMPORTACION PRUEBA", .codigo_moneda = "02", .fecha_Embarque = Today}
         BL.nuevo(BE, TBCompras, TBDet, TBGastos, TBGastos)

@@ -601,7 +601,9 @@ namespace DevExpress.XtraBars
             {
                 const int WM_KEYDOWN = 0x100, WM_SYSKEYDOWN = 0x104;
                 if (m.Msg != WM_KEYDOWN && m.Msg != WM_SYSKEYDOWN) return false;
-                var target = Control.FromChildHandle(m.HWnd)?.FindForm() ?? System.Windows.Forms.Form.ActiveForm;
+                var focused = Control.FromChildHandle(m.HWnd);
+                if (focused is ComboBox cb && cb.DroppedDown) return false; // keys of an open list stay with it
+                var target = focused?.FindForm() ?? System.Windows.Forms.Form.ActiveForm;
                 if (target == null) return false;
                 Keys key = (Keys)(int)(long)m.WParam | Control.ModifierKeys;
                 var live = new List<BarManager>();

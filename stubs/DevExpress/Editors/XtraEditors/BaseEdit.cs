@@ -63,7 +63,7 @@ namespace DevExpress.XtraEditors
             {
                 OnKeyDown(e);
                 properties.RaiseKeyDown(this, e);
-                if (!e.Handled && e.KeyCode == Keys.Enter && EnterMoveNextControl && !(c is TextBox t && t.Multiline))
+                if (!e.Handled && e.KeyCode == Keys.Enter && EnterMoveNextControl && !(c is TextBox t && t.Multiline) && !PopupJustClosed)
                 {
                     Parent?.SelectNextControl(this, true, true, true, true);
                     e.Handled = true; e.SuppressKeyPress = true;
@@ -88,6 +88,9 @@ namespace DevExpress.XtraEditors
         }
 
         protected override void OnLostFocus(EventArgs e) { if (fromInner) base.OnLostFocus(e); }
+
+        /// <summary>True right after a drop-down list closed: the Enter that picked an item does not move on.</summary>
+        protected virtual bool PopupJustClosed => false;
 
         /// <summary>Lets an editor refuse keys its mask does not take.</summary>
         protected virtual void FilterKeyPress(KeyPressEventArgs e) { }

@@ -100,7 +100,9 @@ namespace DevExpress.XtraEditors
 
         protected void RaisePopup() { IsPopupOpen = true; Popup?.Invoke(this, EventArgs.Empty); Properties.RaisePopup(this); }
 
-        protected void RaiseClosed() => IsPopupOpen = false;
+        int closedAt = int.MinValue;
+        protected void RaiseClosed() { IsPopupOpen = false; closedAt = Environment.TickCount; }
+        protected override bool PopupJustClosed => IsPopupOpen || unchecked(Environment.TickCount - closedAt) < 300;
 
         public virtual void ShowPopup()
         {

@@ -65,6 +65,8 @@ namespace DevExpress.XtraEditors
         public string ToolTip { get; set; }
         public SuperToolTip SuperTip { get; set; }
 
+        protected override void OnCreateControl() { base.OnCreateControl(); ApplyAppearance(); }
+
         void ApplyAppearance()
         {
             Appearance.ApplyTo(this);

@@ -150,7 +150,7 @@ namespace DevExpress.XtraEditors.Repository
         public bool ShowPopupShadow { get; set; } = true;
         public bool CloseOnLostFocus { get; set; } = true;
         public bool CloseOnOuterMouseClick { get; set; } = true;
-        public Keys CloseUpKey { get; set; }
+        public KeyShortcut CloseUpKey { get; set; } = KeyShortcut.Empty;
         public Size PopupFormSize { get; set; }
         public Size PopupFormMinSize { get; set; }
         public bool PopupSizeable { get; set; } = true;

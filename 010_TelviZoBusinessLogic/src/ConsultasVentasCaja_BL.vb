@@ -1,0 +1,179 @@
+''' <summary>Queries of the register's sales: the closing's totals and tickets, products sold, sales per salesperson and the customer's
+''' statement. Consultas_Ventas_Caja_BL serves the same queries to the screens that use that name.</summary>
+Public Class ConsultasVentasCaja_BL
+
+    Private Const Valido As String = " c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h"
+
+    ''' <summary>The register's takings between the dates per payment form (imp_s soles, imp_d dollars): the sales' payments, the cash
+    ''' movements under their closing codes (995 fondo, 996 ingresos, 997 salidas, 998 devoluciones) and the currency exchanges (999).</summary>
+    Public Shared Function Listar_Cierre_Caja(ByVal Codigo_Banco As Object, ByVal Cuenta_Banco As Object, ByVal IdEmpresa As Object, ByVal IdSucursal As Object,
+                                              ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Return Datos.Tabla("SELECT x.codigo_forma_pagoventa, COALESCE(f.forma_pagoventa, t.tipo_movimientocaja, 'CAMBIO DE MONEDA') AS forma_pagoventa, " &
+            "SUM(x.imp_s) AS imp_s, SUM(x.imp_d) AS imp_d FROM (" &
+            "SELECT m.codigo_forma_pagoventa, CASE WHEN m.codigo_moneda = '02' THEN 0 ELSE m.importe_total END AS imp_s, CASE WHEN m.codigo_moneda = '02' THEN m.importe_me ELSE 0 END AS imp_d " &
+            "FROM movimiento_caja_venta m INNER JOIN cabecera_documento c ON c.idtransaccion = m.idtransaccion WHERE" & Valido &
+            " AND c.codigo_banco = @b AND c.cuenta_banco = @c AND c.idempresa = @e AND c.idsucursal = @s " &
+            "UNION ALL SELECT t.codigo_forma_pagoventa, CASE WHEN k.codigo_moneda = '02' THEN 0 ELSE k.importe END * CASE WHEN t.tipo = 'S' THEN -1 ELSE 1 END, " &
+            "CASE WHEN k.codigo_moneda = '02' THEN k.importe ELSE 0 END * CASE WHEN t.tipo = 'S' THEN -1 ELSE 1 END FROM movimiento_caja k " &
+            "INNER JOIN tipo_movimiento_caja t ON t.codigo_tipo_movimientocaja = k.codigo_tipo_movimientocaja WHERE k.codigo_banco = @b AND k.cuenta_banco = @c AND k.fecha >= @d AND k.fecha < @h " &
+            "UNION ALL SELECT '999', CASE WHEN z.moneda_cambio = '01' THEN z.importe_cambio ELSE 0 END - CASE WHEN z.moneda_origen = '01' THEN z.importe_origen ELSE 0 END, " &
+            "CASE WHEN z.moneda_cambio = '02' THEN z.importe_cambio ELSE 0 END - CASE WHEN z.moneda_origen = '02' THEN z.importe_origen ELSE 0 END FROM cambio_dinero_caja z " &
+            "WHERE z.codigo_banco = @b AND z.cuenta_banco = @c AND z.fecha >= @d AND z.fecha < @h) x LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = x.codigo_forma_pagoventa " &
+            "LEFT JOIN (SELECT DISTINCT ON (codigo_forma_pagoventa) codigo_forma_pagoventa, tipo_movimientocaja FROM tipo_movimiento_caja) t ON t.codigo_forma_pagoventa = x.codigo_forma_pagoventa " &
+            "GROUP BY x.codigo_forma_pagoventa, f.forma_pagoventa, t.tipo_movimientocaja ORDER BY x.codigo_forma_pagoventa",
+            "@b", CStr(If(Codigo_Banco, "")), "@c", CStr(If(Cuenta_Banco, "")), "@e", CInt(Val(If(IdEmpresa, 0))), "@s", CInt(Val(If(IdSucursal, 0))), "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1))
+    End Function
+
+    ''' <summary>The register's documents of a kind between the dates: Tipo "001" invoices, "002" receipts, "003" credit notes; Manual "S" the
+    ''' pre-printed ones, "N" the tickets; Anulados lists the voided ones instead; VentaPersonal only the staff sales.</summary>
+    Public Shared Function Listar_Cierre_Caja_Documento(ByVal Tipo As String, ByVal Manual As String, ByVal Anulados As Boolean, ByVal VentaPersonal As Boolean,
+                                                        ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Dim docs = Documentos(Tipo)
+        Return Datos.Tabla("SELECT c.idtransaccion, c.codigo_movimiento_caja, c.codigo_documento, c.numero_serie, c.numero_documento, c.documento, c.fecha_documento, c.fecha_creacion, " &
+            "c.idpersona, c.nombre, c.codigo_moneda, m.abreviado AS mon, c.importe_total, c.codigo_estado, c.usuario_creacion FROM cabecera_documento c LEFT JOIN moneda m ON m.codigo_moneda = c.codigo_moneda " &
+            "WHERE c.codigo_documento IN (@d1, @d2) AND c.flag_docmanual = @man AND c.fecha_documento >= @d AND c.fecha_documento < @h AND c.cuenta_banco = @cta " &
+            "AND (c.codigo_estado = '05') = @anul AND (@vp = false OR c.flag_venta_personal = 'S') ORDER BY c.numero_serie, c.numero_documento",
+            "@d1", docs(0), "@d2", docs(1), "@man", If(Manual = "S", "S", "N"), "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@cta", ConfigurationManager.AppSettings("cuenta_banco"),
+            "@anul", Anulados, "@vp", VentaPersonal)
+    End Function
+
+    ''' <summary>The documents issued between the dates per type and series: first and last number and the total.</summary>
+    Public Shared Function CierreCaja_DocEmitidos_Mejorado(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Return Datos.Tabla("SELECT c.codigo_documento, d.abreviado AS doc, c.numero_serie AS serie, MIN(c.numero_documento) AS del, MAX(c.numero_documento) AS al, " &
+            "SUM(CASE WHEN c.codigo_estado = '05' THEN 0 ELSE c.importe_total END) AS importe, COUNT(*) AS cantidad FROM cabecera_documento c " &
+            "LEFT JOIN documento d ON d.codigo_documento = c.codigo_documento WHERE c.fecha_documento >= @d AND c.fecha_documento < @h AND c.cuenta_banco = @cta " &
+            "GROUP BY c.codigo_documento, d.abreviado, c.numero_serie ORDER BY c.codigo_documento, c.numero_serie",
+            "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@cta", ConfigurationManager.AppSettings("cuenta_banco"))
+    End Function
+
+    ''' <summary>Units sold and returned (credit notes) between the dates, in one row (cant_vend, cant_dev).</summary>
+    Public Shared Function Listar_Cierre_Caja_Existencias(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Return Datos.Tabla("SELECT COALESCE(SUM(CASE WHEN c.flag_notacredito = 'S' THEN 0 ELSE l.cantidad END), 0) AS cant_vend, " &
+            "COALESCE(SUM(CASE WHEN c.flag_notacredito = 'S' THEN l.cantidad ELSE 0 END), 0) AS cant_dev FROM detalle_documento l " &
+            "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion WHERE" & Valido, "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1))
+    End Function
+
+    ''' <summary>Credit notes between the dates paid back in cash.</summary>
+    Public Shared Function Listar_Cierre_Caja_Devolucion_Dinero(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Return Datos.Tabla("SELECT c.idtransaccion, c.documento, c.fecha_creacion, m.abreviado AS mon, c.importe_total, c.usuario_creacion FROM cabecera_documento c " &
+            "LEFT JOIN moneda m ON m.codigo_moneda = c.codigo_moneda WHERE c.flag_notacredito = 'S' AND" & Valido &
+            " AND EXISTS (SELECT 1 FROM movimiento_caja_venta v WHERE v.idtransaccion = c.idtransaccion AND v.codigo_forma_pagoventa = '001') ORDER BY c.fecha_creacion",
+            "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1))
+    End Function
+
+    ''' <summary>Lines sold between the dates below the list price (precio_unitario_real is the list price).</summary>
+    Public Shared Function Listar_Cierre_Caja_Cambio_Precio(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Return Datos.Tabla(Lineas & " AND l.precio_unitario_real > 0 AND l.precio_unitario <> l.precio_unitario_real ORDER BY c.documento", "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1))
+    End Function
+
+    ''' <summary>Lines sold between the dates with a discount, with its reason.</summary>
+    Public Shared Function Listar_Cierre_Caja_Cambio_Descuento(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Return Datos.Tabla(Lineas & " AND l.porcentaje_descuento > 0 ORDER BY c.documento", "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1))
+    End Function
+
+    ''' <summary>The customer's documents between the dates on the register and what each still owes; Filtro is given SQL over alias a.</summary>
+    Public Shared Function estadoCuentaCliente(ByVal Codigo_Banco As Object, ByVal Cuenta_Banco As Object, ByVal Desde As Object, ByVal Hasta As Object,
+                                               ByVal IdPersona As Object, ByVal Filtro As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idtransaccion, a.codigo_movimiento_caja, a.fecha_documento AS fecha, d.abreviado AS tipo_documento, a.documento, a.idpersona, a.nombre, " &
+            "a.codigo_moneda, a.importe_total, COALESCE(p.pagado, 0) AS importe_pagado, a.importe_total - COALESCE(p.pagado, 0) AS saldo, a.flag_venta_credito, a.codigo_estado, e.estado " &
+            "FROM cabecera_documento a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
+            "LEFT JOIN (SELECT idtransaccion, SUM(importe_total) AS pagado FROM movimiento_caja_venta WHERE codigo_forma_pagoventa <> '017' GROUP BY idtransaccion) p ON p.idtransaccion = a.idtransaccion " &
+            "WHERE a.codigo_banco = @b AND a.cuenta_banco = @c AND a.fecha_documento >= @d AND a.fecha_documento < @h AND (@p = 0 OR a.idpersona = @p)" & Datos.Filtro(Filtro) &
+            " ORDER BY a.fecha_documento", "@b", CStr(If(Codigo_Banco, "")), "@c", CStr(If(Cuenta_Banco, "")), "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@p", CInt(Val(If(IdPersona, 0))))
+    End Function
+
+    ''' <summary>Lines sold of the brand (0: all) between the dates and hours ("HH:mm").</summary>
+    Public Shared Function ProductosVendidosDetallado(ByVal Codigo_Marca As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal HoraIni As Object, ByVal HoraFin As Object) As DataTable
+        Return Datos.Tabla(Vendidos(Codigo_Marca, HoraIni, HoraFin, "c.documento, c.fecha_documento, l.codigo_producto, p.producto, l.cantidad, l.precio_unitario, " &
+                           "l.precio_unitario_real AS pre_publico, l.porcentaje_descuento, l.glosa_descuento, l.importe_total", "") & " ORDER BY c.fecha_documento",
+                           Horas(Codigo_Marca, Desde, Hasta, HoraIni, HoraFin))
+    End Function
+
+    ''' <summary>Products sold of the brand (0: all) between the dates and hours, summed per product.</summary>
+    Public Shared Function ProductosVendidosResumen(ByVal Codigo_Marca As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal HoraIni As Object, ByVal HoraFin As Object) As DataTable
+        Return Datos.Tabla(Vendidos(Codigo_Marca, HoraIni, HoraFin, "l.codigo_producto, p.producto, SUM(l.cantidad) AS cantidad, SUM(l.importe_total) AS importe_total, " &
+                           "MAX(l.precio_unitario_real) AS pre_publico, CASE WHEN SUM(l.cantidad * l.precio_unitario_real) = 0 THEN 0 ELSE " &
+                           "100 - 100 * SUM(l.importe_total) / SUM(l.cantidad * l.precio_unitario_real) END AS porcentaje_descuento_general, SUM(l.importe_total) AS importe_total_general",
+                           " GROUP BY l.codigo_producto, p.producto") & " ORDER BY p.producto", Horas(Codigo_Marca, Desde, Hasta, HoraIni, HoraFin))
+    End Function
+
+    ''' <summary>Each salesperson's (0: all) sales between the dates: tickets, units, amounts and averages.</summary>
+    Public Shared Function VentasVendedor(ByVal Desde As Object, ByVal Hasta As Object, ByVal IdVendedor As Object) As DataTable
+        Return PorVendedor(Desde, Hasta, " AND (@v = 0 OR c.idvendedor = @v)", "@v", CInt(Val(If(IdVendedor, 0))))
+    End Function
+
+    ''' <summary>The same figures for every branch (the head office's view).</summary>
+    Public Shared Function VentasVendedorCentral(ByVal Desde As Object, ByVal Hasta As Object, ByVal IdVendedor As Object) As DataTable
+        Return VentasVendedor(Desde, Hasta, IdVendedor)
+    End Function
+
+    ''' <summary>Each salesperson's sales of the branch (0: all) between the dates.</summary>
+    Public Shared Function VentasVendedorDetalle(ByVal Desde As Object, ByVal Hasta As Object, ByVal IdSucursal As Object) As DataTable
+        Return PorVendedor(Desde, Hasta, " AND (@s = 0 OR c.idsucursal = @s)", "@s", CInt(Val(If(IdSucursal, 0))))
+    End Function
+
+    ''' <summary>The same figures accumulated from the first day of the month of Hasta.</summary>
+    Public Shared Function VentasVendedorDetalleAcumulado(ByVal Desde As Object, ByVal Hasta As Object, ByVal IdSucursal As Object) As DataTable
+        Dim h = Dia(Hasta)
+        Return VentasVendedorDetalle(New Date(h.Year, h.Month, 1), h, IdSucursal)
+    End Function
+
+    ''' <summary>The same figures between the hours given ("HH:mm") of each day.</summary>
+    Public Shared Function VentasVendedorDetalleXhora(ByVal Desde As Object, ByVal Hasta As Object, ByVal IdSucursal As Object, ByVal HoraIni As Object, ByVal HoraFin As Object) As DataTable
+        Return PorVendedor(Desde, Hasta, " AND (@s = 0 OR c.idsucursal = @s) AND CAST(c.fecha_creacion AS time) BETWEEN CAST(@hi AS time) AND CAST(@hf AS time)",
+                           "@s", CInt(Val(If(IdSucursal, 0))), "@hi", Hora(HoraIni, "00:00"), "@hf", Hora(HoraFin, "23:59"))
+    End Function
+
+    ''' <summary>Sales per branch between the dates.</summary>
+    Public Shared Function VentasVendedorSucursal(ByVal Desde As Object, ByVal Hasta As Object, ByVal IdSucursal As Object) As DataTable
+        Return Datos.Tabla("SELECT c.idsucursal, s.sucursal AS ""Sucursal"", COUNT(DISTINCT c.idtransaccion) AS ""Tickets"", SUM(c.importe_subtotal) AS ""ImporteSubtotal"", " &
+            "SUM(c.importe_total) AS ""ImporteTotal"", SUM(c.importe_total) / NULLIF(COUNT(DISTINCT c.idtransaccion), 0) AS ""TicketPromedio"" FROM cabecera_documento c " &
+            "LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal WHERE" & Valido & " AND (@s = 0 OR c.idsucursal = @s) GROUP BY c.idsucursal, s.sucursal ORDER BY s.sucursal",
+            "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@s", CInt(Val(If(IdSucursal, 0))))
+    End Function
+
+    Private Const Lineas As String = "SELECT c.documento, c.fecha_documento, c.usuario_creacion, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, l.cantidad, " &
+        "l.precio_unitario_real, l.precio_unitario, l.porcentaje_descuento, l.glosa_descuento, l.importe_total FROM detalle_documento l " &
+        "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto WHERE" & Valido
+
+    Private Shared Function PorVendedor(Desde As Object, Hasta As Object, Donde As String, ParamArray p() As Object) As DataTable
+        Dim par As New List(Of Object)({"@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1)})
+        par.AddRange(p)
+        Return Datos.Tabla("SELECT c.idvendedor AS ""CodigoAsesor"", COALESCE(v.persona, 'SIN ASESOR') AS ""Asesor"", s.sucursal AS ""Sucursal"", COUNT(DISTINCT c.idtransaccion) AS ""Tickets"", " &
+            "COALESCE(SUM(u.unidades), 0) AS ""UnidadesVendidas"", SUM(c.importe_subtotal) AS ""ImporteSubtotal"", SUM(c.importe_total) AS ""ImporteTotal"", " &
+            "SUM(c.importe_total) / NULLIF(COUNT(DISTINCT c.idtransaccion), 0) AS ""TicketPromedio"", COALESCE(SUM(u.unidades), 0) / NULLIF(COUNT(DISTINCT c.idtransaccion), 0) AS ""Und/Ticket"" " &
+            "FROM cabecera_documento c LEFT JOIN persona v ON v.idpersona = c.idvendedor LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal " &
+            "LEFT JOIN (SELECT idtransaccion, SUM(cantidad) AS unidades FROM detalle_documento GROUP BY idtransaccion) u ON u.idtransaccion = c.idtransaccion " &
+            "WHERE" & Valido & Donde & " GROUP BY c.idvendedor, v.persona, s.sucursal ORDER BY SUM(c.importe_total) DESC", par.ToArray())
+    End Function
+
+    Private Shared Function Vendidos(Codigo_Marca As Object, HoraIni As Object, HoraFin As Object, Columnas As String, Agrupar As String) As String
+        Return "SELECT " & Columnas & " FROM detalle_documento l INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion " &
+            "LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto WHERE" & Valido & " AND (@m = 0 OR p.codigo_marca = @m) " &
+            "AND CAST(c.fecha_creacion AS time) BETWEEN CAST(@hi AS time) AND CAST(@hf AS time)" & Agrupar
+    End Function
+
+    Private Shared Function Horas(Codigo_Marca As Object, Desde As Object, Hasta As Object, HoraIni As Object, HoraFin As Object) As Object()
+        Return {"@m", CInt(Val(If(Codigo_Marca, 0))), "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@hi", Hora(HoraIni, "00:00"), "@hf", Hora(HoraFin, "23:59")}
+    End Function
+
+    Private Shared Function Hora(v As Object, Defecto As String) As String
+        If v Is Nothing OrElse IsDBNull(v) OrElse CStr(v).Trim() = "" Then Return Defecto
+        If TypeOf v Is Date Then Return CDate(v).ToString("HH:mm")
+        Return CStr(v).Trim()
+    End Function
+
+    Friend Shared Function Dia(v As Object) As Date
+        Return If(DocumentoVenta_BL.Fecha(v), Today).Date
+    End Function
+
+    ''' <summary>The POS document codes (ticket and pre-printed) of each kind of the closing.</summary>
+    Private Shared Function Documentos(Tipo As String) As String()
+        Select Case Tipo
+            Case "001" : Return {ConfigurationManager.AppSettings("doc_ticket_factura"), "001"}
+            Case "002" : Return {ConfigurationManager.AppSettings("doc_ticket_boleta"), "003"}
+            Case Else : Return {ConfigurationManager.AppSettings("doc_ticket_notacredito"), "007"}
+        End Select
+    End Function
+
+End Class

@@ -1,0 +1,383 @@
+Imports System.Collections.Generic
+
+''' <summary>Wholesale sales documents (invoices, notes, letters to collect): the sales document tables cabecera_documento /
+''' detalle_documento with flag_pos 'N', their collections (documento_movimiento: what was received, by whom, on which
+''' distribution order) and the receivables that follow (balance = total - collections not annulled), retentions.</summary>
+Public Class Documento_Transaccion_BL
+
+    ''' <summary>One row per wholesale document with its collections and balance, alias a inside; callers append given SQL
+    ''' filters and close the parenthesis: Cartera &amp; " AND ..." &amp; ") a WHERE ...".</summary>
+    Friend Const Cartera As String = "SELECT * FROM (SELECT a.idtransaccion, a.codigo_documento, c.abreviado AS abreviado, a.numero_serie, a.numero_documento, " &
+        "a.documento, a.documento AS doc, a.documento AS comprobante, a.fecha_documento, a.fecha_documento AS fecha, a.fecha_documento AS fecha_emision, a.fecha_vencimiento, " &
+        "a.fecha_vencimiento AS vencimiento, CAST(CURRENT_DATE - CAST(a.fecha_vencimiento AS date) AS int) AS dias_vence, a.fecha_creacion, a.idpersona, a.idpersona AS codigo_cliente, " &
+        "b.persona, b.persona AS nombre_cliente, b.nombre_comercial, b.numero_identidad, b.direccion_entrega, b.distrito, b.ubigeo, a.codigo_moneda, d.abreviado AS mon, d.moneda, " &
+        "a.tipo_cambio, a.codigo_forpag, f.forma_pago, a.idvendedor, v.vendedor, z.zona, a.iddistribucion, a.idpedido, a.idkardex, a.idvoucher, 0 AS idauditoria_vou, " &
+        "0 AS idauditoria_kardex, 0 AS idprovision, a.glosa, a.comentario, a.documento_ref AS referencia, a.numero_unico, a.codigo_estado, e.estado, a.flag_contabilizado, " &
+        "a.importe_subtotal, a.importe_impuesto AS importe_igv, a.importe_descuento, a.importe_inafecto, a.importe_icbper, a.importe_total, a.importe_total AS total, " &
+        "COALESCE(m.cobrado, 0) AS importe_acuenta, a.importe_total - COALESCE(m.cobrado, 0) AS saldo, a.usuario_creacion, a.maquina_creacion, a.idauditoria, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total END AS importe_total_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE 0 END AS importe_total_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_subtotal END AS importe_subtotal_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_subtotal ELSE 0 END AS importe_subtotal_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_impuesto END AS importe_igv_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_impuesto ELSE 0 END AS importe_igv_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE COALESCE(m.cobrado, 0) END AS importe_acuenta_soles, CASE WHEN a.codigo_moneda = '02' THEN COALESCE(m.cobrado, 0) ELSE 0 END AS importe_acuenta_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total - COALESCE(m.cobrado, 0) END AS importe_saldo_soles, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS importe_saldo_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total - COALESCE(m.cobrado, 0) END AS saldo_total_soles, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS saldo_total_dolares, " &
+        "CASE WHEN CURRENT_DATE - CAST(a.fecha_vencimiento AS date) <= 30 THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS ""30_dias_saldo"", " &
+        "CASE WHEN CURRENT_DATE - CAST(a.fecha_vencimiento AS date) BETWEEN 31 AND 60 THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS ""31_60_dias_saldo"", " &
+        "CASE WHEN CURRENT_DATE - CAST(a.fecha_vencimiento AS date) BETWEEN 61 AND 90 THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS ""61_90_dias_saldo"", " &
+        "CASE WHEN CURRENT_DATE - CAST(a.fecha_vencimiento AS date) BETWEEN 91 AND 120 THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS ""91_120_dias_saldo"", " &
+        "CASE WHEN CURRENT_DATE - CAST(a.fecha_vencimiento AS date) > 120 THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS ""120_mas_dias_saldo"", " &
+        "'N' AS ok FROM cabecera_documento a LEFT JOIN persona b ON b.idpersona = a.idpersona LEFT JOIN documento c ON c.codigo_documento = a.codigo_documento " &
+        "LEFT JOIN moneda d ON d.codigo_moneda = a.codigo_moneda LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado LEFT JOIN forma_pago f ON f.codigo_forpag = a.codigo_forpag " &
+        "LEFT JOIN vendedor v ON v.codigo_vendedor = a.idvendedor LEFT JOIN zona_comercial z ON z.idzona = v.idzona LEFT JOIN orden_distribucion j ON j.iddistribucion = a.iddistribucion " &
+        "LEFT JOIN (SELECT idtransaccion, SUM(importe) AS cobrado FROM documento_movimiento WHERE codigo_estado <> '05' GROUP BY idtransaccion) m ON m.idtransaccion = a.idtransaccion " &
+        "WHERE a.flag_pos = 'N'"
+
+    Private Const Movimientos As String = "SELECT a.idtransaccion, a.movimiento, a.fecha, a.fecha_cobranza, a.codigo_forma_pagoventa, f.forma_pagoventa AS forma_pago, a.codigo_moneda, " &
+        "a.importe, a.importe_mn, a.importe_me, a.importe_mn AS importe_soles, a.importe_me AS importe_dolares, a.tipo_cambio, a.importe_retenido, a.codigo_banco, a.cuenta_banco, " &
+        "a.numero_cheque, a.banco_cheque, a.flag_cheque, a.glosa, a.documento_referencia, a.documento_referencia AS recibo_cobranza, a.iddistribucion, a.idpedido, a.idliquidacion, " &
+        "a.idvoucher, a.idvoucher_cobranza, a.flag_contabilizado, a.idvendedor, a.codigo_estado, a.idauditoria, c.documento, c.idpersona, c.codigo_documento, c.codigo_forpag " &
+        "FROM documento_movimiento a JOIN cabecera_documento c ON c.idtransaccion = a.idtransaccion " &
+        "LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = a.codigo_forma_pagoventa WHERE a.codigo_estado <> '05'"
+
+    ''' <summary>Wholesale documents of the period (dates unset: all) with their balance; Filtro is given SQL over a (document),
+    ''' b (persona), c (documento), f (forma_pago), j (orden_distribucion). The flags of the longer form keep only the documents
+    ''' with a balance (Con_Saldo), without one (Cancelados) or all.</summary>
+    Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String, Optional ByVal FechaCorte As Object = Nothing,
+                                                 Optional ByVal Cancelados As Boolean = False, Optional ByVal Con_Saldo As Boolean = False, Optional ByVal Todos As Boolean = False,
+                                                 Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False) As DataTable
+        Dim saldo = If(Con_Saldo, " WHERE a.saldo <> 0", If(Cancelados, " WHERE a.saldo = 0", ""))
+        Return Datos.Tabla(Cartera & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & " ORDER BY a.fecha_documento DESC, a.idtransaccion DESC",
+                           "@ini", FechaIni, "@fin", FechaFin)
+    End Function
+
+    ''' <summary>Documents sold on credit, with the collections of the period to account for.</summary>
+    Public Shared Function Listar_Todos_Cabecera_Credito(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+        Return Datos.Tabla(Movimientos & " AND c.codigo_forpag <> '001' AND c.flag_pos = 'N'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_cobranza") & Datos.Filtro(Filtro) &
+                           " ORDER BY a.fecha_cobranza, a.idtransaccion", "@ini", FechaIni, "@fin", FechaFin)
+    End Function
+
+    Public Shared Function Listar_Todos_Detalles(ByVal IdTransaccion As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idtransaccion, a.secuencia, a.codigo_producto, COALESCE(a.producto, p.producto) AS producto, p.codigo_unimed, a.cantidad, a.cantidad_regalo, " &
+                           "a.precio_unitario, a.porcentaje_descuento AS porc_descuento, a.importe_descuento AS descuento, a.importe_subtotal, a.importe_impuesto, a.importe_total, " &
+                           "a.flag_inafecto, a.costo_unitario FROM detalle_documento a LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto WHERE a.idtransaccion = @id ORDER BY a.secuencia",
+                           "@id", CInt(Val(If(IdTransaccion, 0))))
+    End Function
+
+    Public Shared Function Listar_Todos_Movimientos(ByVal IdTransaccion As Object) As DataTable
+        Return Datos.Tabla(Movimientos & " AND a.idtransaccion = @id ORDER BY a.movimiento", "@id", CInt(Val(If(IdTransaccion, 0))))
+    End Function
+
+    Public Shared Function ListaTodosMovimientosPorOD(ByVal IdDistribucion As Object) As DataTable
+        Return Datos.Tabla(Movimientos & " AND a.iddistribucion = @id ORDER BY a.idtransaccion, a.movimiento", "@id", CInt(Val(If(IdDistribucion, 0))))
+    End Function
+
+    Public Shared Function ListaTodosMovimientosPorFechas(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal IdVendedor As Object) As DataTable
+        Return Datos.Tabla(Movimientos & " AND (@v = 0 OR a.idvendedor = @v OR c.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin) & " ORDER BY a.fecha",
+                           "@ini", FechaIni, "@fin", FechaFin, "@v", CInt(Val(If(IdVendedor, 0))))
+    End Function
+
+    ''' <summary>The document with its lines and collections; an empty entity when there is none.</summary>
+    Public Shared Function Obtener_Cabecera(ByVal IdTransaccion As Object) As Documento_Transaccion_BE
+        Dim BE = Obtener_Cabecera_Light(IdTransaccion)
+        If BE.IdTransaccion = 0 Then Return BE
+        BE.Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)
+        For Each r As DataRow In Datos.Tabla("SELECT a.*, a.porcentaje_descuento AS porc_descuento, a.importe_descuento AS descuento FROM detalle_documento a WHERE a.idtransaccion = @id ORDER BY a.secuencia", "@id", BE.IdTransaccion).Rows
+            BE.Detalles.Add(Datos.Llenar(r, New Documento_Transaccion_BE.DetalleBE))
+        Next
+        BE.Movimientos = Datos.Lista(Of Documento_Transaccion_BE.MovimientoBE)("SELECT * FROM documento_movimiento WHERE idtransaccion = @id ORDER BY movimiento", "@id", BE.IdTransaccion)
+        Return BE
+    End Function
+
+    Public Shared Function Obtener_Cabecera_Light(ByVal IdTransaccion As Object) As Documento_Transaccion_BE
+        Return If(Datos.Obtener(Of Documento_Transaccion_BE)("SELECT a.*, a.importe_impuesto AS importe_igv, a.porcentaje_impuesto AS porc_impuesto, a.documento_ref AS documento_referencia, " &
+                  "a.idtransaccion_referencia AS idtransaccion_origen, a.nombre, a.identidad AS RucCliente, a.porcentaje_descuento AS porc_descuento FROM cabecera_documento a WHERE a.idtransaccion = @id",
+                  "@id", CInt(Val(If(IdTransaccion, 0)))), New Documento_Transaccion_BE)
+    End Function
+
+    Public Shared Function Obener_Id_Transaccion(ByVal Codigo_Documento As Object, ByVal Numero_Serie As Object, ByVal Numero_Documento As Object) As Integer
+        Return CInt(Val(If(Datos.Escalar("SELECT idtransaccion FROM cabecera_documento WHERE codigo_documento = @d AND numero_serie = @s AND numero_documento = @n AND codigo_estado <> '05'",
+                                         "@d", CStr(Codigo_Documento), "@s", CInt(Val(If(Numero_Serie, 0))), "@n", CInt(Val(If(Numero_Documento, 0)))), 0)))
+    End Function
+
+    ''' <summary>Records the document with its lines and collections (and the stock exit, when a kardex is given); returns its id.</summary>
+    Public Shared Function Nuevo(ByVal BE As Documento_Transaccion_BE, Optional ByVal BE_Vou As Voucher_BE = Nothing, Optional ByVal BE_Kardex As Kardex_BE = Nothing,
+                                 Optional ByVal BEMovimientos As List(Of Documento_Transaccion_BE.MovimientoBE) = Nothing, Optional ByVal BE_Kardex2 As Object = Nothing,
+                                 Optional ByVal Otro As Object = Nothing) As Integer
+        Using l As New Datos.Lote()
+            If BE.IdEmpresa = 0 Then BE.IdEmpresa = Datos.IdEmpresa()
+            If BE.IdSucursal = 0 Then BE.IdSucursal = Datos.IdSucursal()
+            If BE.Numero_Documento = 0 Then
+                BE.Numero_Documento = CInt(l.Escalar("SELECT COALESCE(MAX(numero_documento), 0) + 1 FROM cabecera_documento WHERE codigo_documento = @d AND numero_serie = @s",
+                                                     "@d", BE.Codigo_Documento, "@s", BE.Numero_Serie))
+            End If
+            If String.IsNullOrEmpty(BE.Codigo_Estado) Then BE.Codigo_Estado = "01"
+            BE.IdAuditoria = l.Auditar(0, "CREACION")
+            If BE_Vou IsNot Nothing AndAlso BE_Vou.IdVoucher > 0 Then BE.IdVoucher = BE_Vou.IdVoucher
+            BE.IdTransaccion = l.Insertar("INSERT INTO cabecera_documento (idempresa, idsucursal, idalmacen, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, " &
+                "fecha_vencimiento, idpersona, tipo_persona, nombre, identidad, tipo_identidad_sunat, direccion, direccion_entrega, codigo_moneda, tipo_cambio, codigo_forpag, " &
+                "porcentaje_impuesto, importe_subtotal, importe_impuesto, importe_descuento, importe_inafecto, importe_total, porcentaje_descuento, codigo_estado, codigo_banco, cuenta_banco, " &
+                "idvendedor, documento_ref, idtransaccion_referencia, glosa, comentario, idvoucher, iddistribucion, idproyecto, numero_unico, flag_afecta_inventario, flag_consignacion, " &
+                "flag_pos, flag_enviado, usuario_creacion, maquina_creacion, idauditoria) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
+                "@doc, @Fecha_Documento, @Fecha_Vencimiento, @IdPersona, @Tipo_Persona, @Nombre, @RucCliente, @Tipo_Identidad_Sunat, @Direccion, @Direccion_Entrega, @Codigo_Moneda, " &
+                "@Tipo_Cambio, @Codigo_ForPag, @Porc_Impuesto, @Importe_SubTotal, @Importe_IGV, @Importe_Descuento, @Importe_Inafecto, @Importe_Total, @Porc_Descuento, @Codigo_Estado, " &
+                "@Codigo_Banco, @Cuenta_Banco, @IdVendedor, @Documento_Referencia, @IdTransaccion_Origen, @Glosa, @Comentario, @IdVoucher, @IdDistribucion, @IdProyecto, @Numero_Unico, " &
+                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', @usuario, @maquina, @IdAuditoria)",
+                Datos.DeBE(BE, "@doc", Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
+            Lineas(l, BE, BEMovimientos)
+            l.Confirmar()
+        End Using
+        If BE_Kardex IsNot Nothing Then
+            BE_Kardex.Idtransaccion = BE.IdTransaccion
+            BE.IdKardex = Kardex_BL.Nuevo(BE_Kardex, Nothing, Nothing, Nothing, Nothing)
+            Datos.Ejecutar("UPDATE cabecera_documento SET idkardex = @k WHERE idtransaccion = @id", "@k", BE.IdKardex, "@id", BE.IdTransaccion)
+        End If
+        Return BE.IdTransaccion
+    End Function
+
+    ''' <summary>The same save for the online orders; the notice to the queue (EnviarColaMQ of 008, taken as Object since
+    ''' 008 refers to this project) is sent by the caller's client after the save.</summary>
+    Public Shared Function Nuevo_Online(ByVal BE As Documento_Transaccion_BE, ByVal BE_Vou As Voucher_BE, ByVal BE_Kardex As Kardex_BE,
+                                        ByVal BEMovimientos As List(Of Documento_Transaccion_BE.MovimientoBE), ByVal Otro As Object, ByVal EnvioMQ As Object) As Integer
+        Return Nuevo(BE, BE_Vou, BE_Kardex, BEMovimientos)
+    End Function
+
+    Public Shared Function Actualiza(ByVal BE As Documento_Transaccion_BE, Optional ByVal BE_Vou As Voucher_BE = Nothing, Optional ByVal BE_Kardex As Kardex_BE = Nothing,
+                                     Optional ByVal BEMovimientos As List(Of Documento_Transaccion_BE.MovimientoBE) = Nothing) As Boolean
+        Using l As New Datos.Lote()
+            BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "MODIFICACION")
+            Dim n = l.Ejecutar("UPDATE cabecera_documento SET fecha_documento = @Fecha_Documento, fecha_vencimiento = @Fecha_Vencimiento, idpersona = @IdPersona, nombre = @Nombre, " &
+                "identidad = @RucCliente, direccion = @Direccion, direccion_entrega = @Direccion_Entrega, codigo_moneda = @Codigo_Moneda, tipo_cambio = @Tipo_Cambio, " &
+                "codigo_forpag = @Codigo_ForPag, porcentaje_impuesto = @Porc_Impuesto, importe_subtotal = @Importe_SubTotal, importe_impuesto = @Importe_IGV, " &
+                "importe_descuento = @Importe_Descuento, importe_inafecto = @Importe_Inafecto, importe_total = @Importe_Total, idvendedor = @IdVendedor, glosa = @Glosa, " &
+                "comentario = @Comentario, documento_ref = @Documento_Referencia, iddistribucion = @IdDistribucion, idauditoria = @IdAuditoria WHERE idtransaccion = @IdTransaccion", Datos.DeBE(BE))
+            l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)
+            If BEMovimientos IsNot Nothing Then l.Ejecutar("DELETE FROM documento_movimiento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)
+            Lineas(l, BE, BEMovimientos)
+            l.Confirmar()
+            Return n > 0
+        End Using
+    End Function
+
+    Private Shared Sub Lineas(ByVal l As Datos.Lote, ByVal BE As Documento_Transaccion_BE, ByVal BEMovimientos As List(Of Documento_Transaccion_BE.MovimientoBE))
+        Dim s = 0
+        If BE.Detalles IsNot Nothing Then
+            For Each d In BE.Detalles
+                s += 1
+                l.Ejecutar("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, cantidad_regalo, precio_unitario, porcentaje_descuento, " &
+                    "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto) VALUES (@id, @s, @Codigo_Producto, @Producto, @Cantidad, @Cantidad_Regalo, " &
+                    "@Precio_Unitario, @Porc_Descuento, @Descuento, @Importe_SubTotal, @Importe_Impuesto, @Importe_Total, COALESCE(@Flag_Inafecto, 'N'))", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
+            Next
+        End If
+        Dim movs = If(BEMovimientos, BE.Movimientos)
+        If movs IsNot Nothing Then
+            For Each m In movs
+                m.idtransaccion = BE.IdTransaccion
+                GrabarMovimiento(l, m)
+            Next
+        End If
+    End Sub
+
+    Private Shared Sub GrabarMovimiento(ByVal l As Datos.Lote, ByVal m As Documento_Transaccion_BE.MovimientoBE)
+        l.Ejecutar("INSERT INTO documento_movimiento (idtransaccion, movimiento, fecha, fecha_cobranza, codigo_forma_pagoventa, codigo_moneda, importe, importe_mn, importe_me, " &
+            "tipo_cambio, importe_retenido, codigo_banco, cuenta_banco, glosa, documento_referencia, iddistribucion, idpedido, idliquidacion, flag_contabilizado, codigo_estado, idauditoria) " &
+            "SELECT @id, COALESCE(MAX(movimiento), 0) + 1, COALESCE(@fecha, CURRENT_TIMESTAMP), COALESCE(CAST(@fc AS timestamp), @fecha, CURRENT_TIMESTAMP), @codigo_forma_pagoventa, " &
+            "@codigo_moneda, @importe, @importe_mn, @importe_me, @tipo_cambio, @importe_retenido, @codigo_banco, @cuenta_banco, @glosa, @documento_referencia, @iddistribucion, @idpedido, " &
+            "@idliquidacion, 'N', COALESCE(@codigo_estado, '01'), @idauditoria FROM documento_movimiento WHERE idtransaccion = @id",
+            Datos.DeBE(m, "@id", m.idtransaccion, "@fc", If(IsDate(m.fecha_cobranza), CDate(m.fecha_cobranza), Nothing), "@iddistribucion", m.iddistribucion))
+    End Sub
+
+    ''' <summary>Records the collections given (route liquidation): each on its document.</summary>
+    Public Shared Function registraMovimientos(ByVal Lista As List(Of Documento_Transaccion_BE.MovimientoBE)) As Boolean
+        Using l As New Datos.Lote()
+            For Each m In Lista
+                GrabarMovimiento(l, m)
+            Next
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
+    Public Shared Function EliminaMovimiento(ByVal IdTransaccion As Object, ByVal Movimiento As Object) As Boolean
+        Return Datos.Ejecutar("UPDATE documento_movimiento SET codigo_estado = '05' WHERE idtransaccion = @id AND movimiento = @m",
+                              "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0)))) > 0
+    End Function
+
+    Public Shared Function Contar_Registro_Movimientos(ByVal Movimiento As Object, ByVal IdTransaccion As Object) As Integer
+        Return CInt(Datos.Escalar("SELECT COUNT(*) FROM documento_movimiento WHERE idtransaccion = @id AND codigo_estado <> '05' AND (@m = 0 OR movimiento = @m)",
+                                  "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0)))))
+    End Function
+
+    ''' <summary>Annuls the document (and its collections); a document with collections received cannot be annulled.</summary>
+    Public Shared Function Anula(ByVal IdTransaccion As Object, ByVal IdAuditoria As Object, ByVal Doc As Object, ByVal IdVoucher As Object, ByVal IdAuditoria_Vou As Object,
+                                 ByVal IdKardex As Object, ByVal IdAuditoria_Kardex As Object, ByVal Opcion As Object, ByVal Motivo As Object) As Boolean
+        Dim id = CInt(Val(If(IdTransaccion, 0)))
+        If Contar_Registro_Movimientos(0, id) > 0 AndAlso CInt(Val(If(Opcion, 0))) = 0 Then Return False
+        Using l As New Datos.Lote()
+            Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULACION", CStr(If(Motivo, "")))
+            l.Ejecutar("UPDATE cabecera_documento SET codigo_estado = '05', motivo_anulacion = @m, idauditoria = @aud WHERE idtransaccion = @id",
+                       "@m", CStr(If(Motivo, "")), "@aud", aud, "@id", id)
+            l.Ejecutar("UPDATE documento_movimiento SET codigo_estado = '05' WHERE idtransaccion = @id", "@id", id)
+            If CInt(Val(If(IdKardex, 0))) > 0 Then l.Ejecutar("UPDATE kardex SET codigo_estado = '05' WHERE idkardex = @k", "@k", CInt(Val(IdKardex)))
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
+    ''' <summary>Deletes a document never used (no collections): its lines, its stock movement.</summary>
+    Public Shared Function Elimina(ByVal IdTransaccion As Object, ByVal IdVoucher As Object, ByVal IdKardex As Object) As Boolean
+        Dim id = CInt(Val(If(IdTransaccion, 0)))
+        If Contar_Registro_Movimientos(0, id) > 0 Then Return False
+        Using l As New Datos.Lote()
+            l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", id)
+            l.Ejecutar("DELETE FROM documento_movimiento WHERE idtransaccion = @id", "@id", id)
+            If CInt(Val(If(IdKardex, 0))) > 0 Then
+                l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", CInt(Val(IdKardex)))
+                l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", CInt(Val(IdKardex)))
+            End If
+            Dim n = l.Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)
+            l.Confirmar()
+            Return n > 0
+        End Using
+    End Function
+
+    Public Shared Sub actualizaVoucher(ByVal IdTransaccion As Object, ByVal IdVoucher As Object)
+        Datos.Ejecutar("UPDATE cabecera_documento SET idvoucher = @v, flag_contabilizado = 'S' WHERE idtransaccion = @id", "@v", CInt(Val(If(IdVoucher, 0))), "@id", CInt(Val(If(IdTransaccion, 0))))
+    End Sub
+
+    Public Shared Sub actualizaVoucherCobranza(ByVal IdTransaccion As Object, ByVal Secuencia As Object, ByVal IdVoucher As Object, ByVal Fecha As Object)
+        Datos.Ejecutar("UPDATE documento_movimiento SET idvoucher_cobranza = @v, flag_contabilizado = 'S' WHERE idtransaccion = @id AND (movimiento = @s OR @s = 0)",
+                       "@v", CInt(Val(If(IdVoucher, 0))), "@id", CInt(Val(If(IdTransaccion, 0))), "@s", CInt(Val(If(Secuencia, 0))))
+    End Sub
+
+    Public Shared Sub actualizaVoucherCobranzaCredito(ByVal IdTransaccion As Object, ByVal Movimiento As Object, ByVal IdVoucher As Object, ByVal Fecha_Cobranza As Object)
+        actualizaVoucherCobranza(IdTransaccion, Movimiento, IdVoucher, Fecha_Cobranza)
+    End Sub
+
+    ''' <summary>True when the collection was already accounted for.</summary>
+    Public Shared Function ObtenerFecha(ByVal IdTransaccion As Object, ByVal Fecha_Cobranza As Object, ByVal Movimiento As Object) As Boolean
+        Return CInt(Datos.Escalar("SELECT COUNT(*) FROM documento_movimiento WHERE idtransaccion = @id AND movimiento = @m AND flag_contabilizado = 'S'",
+                                  "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0))))) > 0
+    End Function
+
+    ''' <summary>The document (other than annulled) that refers to this one, e.g. its credit note; "" when none.</summary>
+    Public Shared Function Obener_Documento_Referencia_de_un_Documento(ByVal IdTransaccion As Object) As String
+        Return CStr(If(Datos.Escalar("SELECT MIN(documento) FROM cabecera_documento WHERE idtransaccion_referencia = @id AND codigo_estado <> '05'", "@id", CInt(Val(If(IdTransaccion, 0)))), ""))
+    End Function
+
+    ''' <summary>The amount for which the credit note was used as payment of other documents; "" when never used.</summary>
+    Public Shared Function Verificar_Documento_en_Movimiento_documento(ByVal IdTransaccion As Object) As String
+        Dim v = Datos.Escalar("SELECT SUM(importe) FROM documento_movimiento WHERE idtransaccion_notacredito = @id AND codigo_estado <> '05'", "@id", CInt(Val(If(IdTransaccion, 0))))
+        Return If(v Is Nothing, "", CStr(v))
+    End Function
+
+    Public Shared Function estadoCuentaPorPersona(ByVal IdPersona As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+        Return EstadoCuenta("a.idpersona = @id", IdPersona, FechaIni, FechaFin, Filtro)
+    End Function
+
+    Public Shared Function estadoCuentaPorVendedor(ByVal IdVendedor As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+        Return EstadoCuenta("a.idvendedor = @id", IdVendedor, FechaIni, FechaFin, Filtro)
+    End Function
+
+    ''' <summary>Each document of the period with each of its collections (one row per collection, or one without any).</summary>
+    Private Shared Function EstadoCuenta(ByVal Quien As String, ByVal Id As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+        Return Datos.Tabla("SELECT a.idtransaccion, a.documento, a.fecha_documento, a.persona, a.vendedor, a.forma_pago, a.importe_total, a.estado, a.saldo, mv.fecha_cobranza, " &
+            "mv.importe AS importe_acuenta, mv.documento_referencia AS recibo_cobranza FROM (" & Cartera & " AND " & Quien & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
+            Datos.Filtro(Filtro) & ") a LEFT JOIN documento_movimiento mv ON mv.idtransaccion = a.idtransaccion AND mv.codigo_estado <> '05' ORDER BY a.fecha_documento, a.idtransaccion, mv.movimiento",
+            "@id", CInt(Val(If(Id, 0))), "@ini", FechaIni, "@fin", FechaFin)
+    End Function
+
+    ''' <summary>Sales collected by the seller in the period and the commission they earn (vendedor.porc_comision).</summary>
+    Public Shared Function ComisionesPorVendedorPorFechas(ByVal IdVendedor As Object, ByVal FechaIni As Date, ByVal FechaFin As Date) As DataTable
+        Return Datos.Tabla("SELECT c.idvendedor, v.vendedor, c.documento, c.fecha_documento, p.persona, mv.fecha, mv.importe, v.porc_comision, " &
+            "ROUND(mv.importe * v.porc_comision / 100, 2) AS comision FROM documento_movimiento mv JOIN cabecera_documento c ON c.idtransaccion = mv.idtransaccion " &
+            "JOIN vendedor v ON v.codigo_vendedor = c.idvendedor LEFT JOIN persona p ON p.idpersona = c.idpersona WHERE mv.codigo_estado <> '05' AND (@v = 0 OR c.idvendedor = @v) " &
+            "AND CAST(mv.fecha AS date) BETWEEN @ini AND @fin ORDER BY v.vendedor, mv.fecha", "@v", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni.Date, "@fin", FechaFin.Date)
+    End Function
+
+    ''' <summary>Per customer of the seller: documents, amount sold and collected in the period.</summary>
+    Public Shared Function recordPorClientesPorFechas(ByVal IdVendedor As Object, ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idpersona, a.persona, a.numero_identidad, COUNT(*) AS documentos, SUM(a.importe_total) AS importe_total, SUM(a.importe_acuenta) AS importe_acuenta, " &
+            "SUM(a.saldo) AS saldo FROM (" & Cartera & " AND a.codigo_estado <> '05' AND (@v = 0 OR a.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
+            ") a GROUP BY a.idpersona, a.persona, a.numero_identidad ORDER BY SUM(a.importe_total) DESC", "@v", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni, "@fin", FechaFin)
+    End Function
+
+    ''' <summary>The route's sales to liquidate; Filtro is given SQL over a (document) and j (its distribution order).</summary>
+    Public Shared Function liquidacionVentas(ByVal Filtro As String) As DataTable
+        Return Datos.Tabla(Cartera & Datos.Filtro(Filtro) & ") a ORDER BY a.idtransaccion")
+    End Function
+
+    Public Shared Function traerTiposNC(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+        Return Datos.Tabla(Cartera & " AND c.flag_notacredito = 'S'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento",
+                           "@ini", FechaIni, "@fin", FechaFin)
+    End Function
+
+    Public Shared Function VentasFormasPago(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
+        Return Datos.Tabla("SELECT mv.codigo_forma_pagoventa, f.forma_pagoventa, c.codigo_moneda, COUNT(*) AS cantidad, SUM(mv.importe) AS importe FROM documento_movimiento mv " &
+            "JOIN cabecera_documento c ON c.idtransaccion = mv.idtransaccion LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = mv.codigo_forma_pagoventa " &
+            "WHERE mv.codigo_estado <> '05' AND CAST(mv.fecha AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) GROUP BY mv.codigo_forma_pagoventa, f.forma_pagoventa, c.codigo_moneda " &
+            "ORDER BY mv.codigo_forma_pagoventa", "@ini", FechaIni, "@fin", FechaFin)
+    End Function
+
+    ''' <summary>Documents of customers enrolled in the miles programme (persona with idlead) in the period.</summary>
+    Public Shared Function ListaMillasBenefit(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
+        Return Datos.Tabla("SELECT a.documento, a.fecha_documento, p.persona, p.numero_identidad, p.idlead, a.importe_total, FLOOR(a.importe_total) AS millas FROM cabecera_documento a " &
+            "JOIN persona p ON p.idpersona = a.idpersona WHERE a.codigo_estado <> '05' AND COALESCE(p.idlead, '') <> '' " &
+            "AND CAST(a.fecha_documento AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) ORDER BY a.fecha_documento", "@ini", FechaIni, "@fin", FechaFin)
+    End Function
+
+    ''' <summary>The product whose customer sku (sku_cliente) or own code is the one given.</summary>
+    Public Shared Function buscaSkuPedidoInterno(ByVal Sku As Object) As Producto_BE
+        Return If(Datos.Obtener(Of Producto_BE)("SELECT p.* FROM producto p WHERE p.codigo_producto = COALESCE((SELECT MIN(s.codigo_producto) FROM sku_cliente s WHERE s.sku_cliente = @s), @s)",
+                                               "@s", CStr(If(Sku, ""))), New Producto_BE)
+    End Function
+
+    ''' <summary>The printed invoice: tables Cabecera and Detalle of the document.</summary>
+    Public Shared Function ImprimirFacturaElectronica(ByVal BE As Documento_Transaccion_BE) As DataSet
+        Dim ds As New DataSet
+        Dim c = Datos.Tabla(Cartera & " AND a.idtransaccion = @id) a", "@id", BE.IdTransaccion)
+        c.TableName = "Cabecera"
+        Dim d = Listar_Todos_Detalles(BE.IdTransaccion)
+        d.TableName = "Detalle"
+        ds.Tables.Add(c)
+        ds.Tables.Add(d)
+        Return ds
+    End Function
+
+    ''' <summary>Marks the electronic documents of the series as sent in the day's summary.</summary>
+    Public Shared Sub ResumenFacturaElectronica(ByVal SerieDocumento As Object)
+        Datos.Ejecutar("UPDATE cabecera_documento SET flag_enviado = 'S' WHERE numero_serie = @s AND flag_pos = 'N' AND flag_enviado = 'N'", "@s", CInt(Val(If(SerieDocumento, 0))))
+    End Sub
+
+    Public Shared Function guardaRetencionEcuador(ByVal BE As Retencion_BE, ByVal Lista As List(Of Documento_Transaccion_BE.MovimientoBE)) As Boolean
+        Using l As New Datos.Lote()
+            For Each m In If(Lista, New List(Of Documento_Transaccion_BE.MovimientoBE))
+                If m.idtransaccion = 0 Then m.idtransaccion = BE.Idtransaccion
+                GrabarMovimiento(l, m)
+            Next
+            BE.Idretencion = l.Insertar("INSERT INTO retencion (idtransaccion, idmovimiento, numero_establecimiento, punto_emision, numero_documento, rubro, autorizacion, porcentaje, importe, " &
+                "importe_documento) VALUES (@Idtransaccion, @Idmovimiento, @Numero_establecimiento, @Punto_emision, @Numero_documento, @Rubro, @Autorizacion, @Porcentaje, @Importe, @Importe_documento)",
+                Datos.DeBE(BE))
+            l.Confirmar()
+        End Using
+        Return BE.Idretencion > 0
+    End Function
+
+    Public Shared Function actualizaRetencionEcuador(ByVal BE As Retencion_BE, ByVal Lista As List(Of Documento_Transaccion_BE.MovimientoBE)) As Boolean
+        Datos.Ejecutar("DELETE FROM retencion WHERE idtransaccion = @Idtransaccion", Datos.DeBE(BE))
+        Datos.Ejecutar("UPDATE documento_movimiento SET codigo_estado = '05' WHERE idtransaccion = @Idtransaccion AND importe_retenido <> 0", Datos.DeBE(BE))
+        Return guardaRetencionEcuador(BE, Lista)
+    End Function
+
+    Public Shared Function traerRetencion(ByVal IdTransaccion As Object) As Retencion_BE
+        Return If(Datos.Obtener(Of Retencion_BE)("SELECT * FROM retencion WHERE idtransaccion = @id AND codigo_estado <> '05' ORDER BY idretencion DESC", "@id", CInt(Val(If(IdTransaccion, 0)))), New Retencion_BE)
+    End Function
+
+    Public Shared Function traerRetenciones(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
+        Return Datos.Tabla("SELECT r.*, c.documento, c.fecha_documento, p.persona, p.numero_identidad FROM retencion r JOIN cabecera_documento c ON c.idtransaccion = r.idtransaccion " &
+            "LEFT JOIN persona p ON p.idpersona = c.idpersona WHERE r.codigo_estado <> '05' AND CAST(r.fecha AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) ORDER BY r.fecha",
+            "@ini", FechaIni, "@fin", FechaFin)
+    End Function
+
+End Class

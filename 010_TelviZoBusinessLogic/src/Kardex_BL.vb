@@ -1,0 +1,514 @@
+''' <summary>Warehouse documents (kardex: header, detalle_kardex: lines). A document is an entry (tipo_movimiento E) or an
+''' exit (S) as its movement (almacen_movimiento.entrada_salida) says; the stock of a product in a warehouse is the sum of
+''' its lines, exits negative, over documents not annulled (codigo_estado 05).</summary>
+Public Class Kardex_BL
+
+    Friend Const Stock As String = "SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END)"
+    Friend Const Movs As String = "FROM kardex k INNER JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.codigo_estado <> '05'"
+
+    Friend Const Cabecera As String = "SELECT a.idkardex, a.idempresa, a.idalmacen, al.almacen, a.codigo_documento, a.numero_serie, a.numero_documento, " &
+        "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha, a.fecha_traslado, a.idmovimiento, " &
+        "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, a.codigo_moneda, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
+        "a.idkardex_referencia, a.idkardex_origen, a.idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, " &
+        "a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, a.flag_recepcionado, a.obs_recepcionado, " &
+        "a.flag_consignacion, a.flag_impreso, a.folio, a.glosa, a.codigo_estado, e.estado, a.idvoucher, a.usuario_creador, a.idauditoria, " &
+        "(SELECT SUM(x.cantidad) FROM detalle_kardex x WHERE x.idkardex = a.idkardex) AS cantidad " &
+        "FROM kardex a LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen_movimiento m ON m.idmovimiento = a.idmovimiento " &
+        "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1"
+
+    Friend Const Detalle As String = "SELECT d.idkardex, d.secuencia, d.codigo_producto, p.producto, d.codigo_unimed, d.codigo_unimed AS unidad_medida, d.cantidad, " &
+        "d.precio_unitario, d.costo_movimiento, d.costo_movimientod, d.precio_venta, d.importe_total, d.idorden, d.idrequerimiento, d.idsolicitud, d.idpedido, " &
+        "d.idseparacion, d.idkardex_referencia, d.idmaquinaria, d.partida, d.numero_lote, d.glosa_detalle, d.cantidad_facturada, d.cantidad_devuelta, d.codigo_estado, " &
+        "k.idalmacen, k.fecha, k.tipo_movimiento FROM detalle_kardex d INNER JOIN kardex k ON k.idkardex = d.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE 1 = 1"
+
+    Friend Shared Function Id(v As Object) As Integer
+        If v Is Nothing OrElse IsDBNull(v) Then Return 0
+        If TypeOf v Is [Enum] Then Return Convert.ToInt32(v)
+        Return CInt(Val(v.ToString()))
+    End Function
+
+    Friend Shared Function Fecha(v As Object, porDefecto As Date) As Date
+        If v Is Nothing OrElse IsDBNull(v) OrElse v.ToString() = "" Then Return porDefecto
+        Dim f = CDate(v)
+        Return If(f.Year < 1753, porDefecto, f)
+    End Function
+
+    ''' <summary>Stock of the product in the warehouse (0: every warehouse) up to the date.</summary>
+    Friend Shared Function StockA(Codigo_Producto As Object, IdAlmacen As Object, Optional Hasta As Date = Nothing) As Decimal
+        Return CDec(Val(If(Datos.Escalar("SELECT " & Stock & " " & Movs & " AND d.codigo_producto = @p AND (@a = 0 OR k.idalmacen = @a) AND k.fecha < @h",
+                                       "@p", CStr(If(Codigo_Producto, "")), "@a", Id(IdAlmacen), "@h", If(Hasta.Year < 1753, Date.MaxValue.Date, Hasta.Date.AddDays(1))), 0)))
+    End Function
+
+    ''' <summary>Weighted average cost of the product's entries in the warehouse (in soles, or in dollars for moneda 002).</summary>
+    Friend Shared Function Costo(Codigo_Producto As Object, IdAlmacen As Object, Optional Moneda As Object = Nothing) As Decimal
+        Dim col = If(CStr(If(Moneda, "")) = "002", "d.costo_movimientod", "d.costo_movimiento")
+        Return CDec(Val(If(Datos.Escalar("SELECT SUM(d.cantidad * " & col & ") / NULLIF(SUM(d.cantidad), 0) " & Movs & " AND k.tipo_movimiento = 'E' " &
+                                       "AND d.codigo_producto = @p AND (@a = 0 OR k.idalmacen = @a) AND " & col & " > 0", "@p", CStr(If(Codigo_Producto, "")), "@a", Id(IdAlmacen)), 0)))
+    End Function
+
+    Public Shared Function Listar_Todos_Detalles(ByVal IdKardex As Object, ByVal IdAlmacen As Object) As DataTable
+        Return Datos.Tabla(Detalle & " AND d.idkardex = @id AND (@a = 0 OR k.idalmacen = @a) ORDER BY d.secuencia", "@id", Id(IdKardex), "@a", Id(IdAlmacen))
+    End Function
+
+    Public Shared Function ListarDetallesPorPadres(ByVal IdKardex As Object, ByVal IdAlmacen As Object) As DataTable
+        Return Datos.Tabla(Detalle & " AND (d.idkardex = @id OR d.idkardex IN (SELECT x.idkardex FROM kardex x WHERE x.idkardex_referencia = @id)) " &
+                           "AND (@a = 0 OR k.idalmacen = @a) ORDER BY d.idkardex, d.secuencia", "@id", Id(IdKardex), "@a", Id(IdAlmacen))
+    End Function
+
+    ''' <summary>The document by its id, or by series, number and document type; with its lines.</summary>
+    Public Shared Function Obtener_Cabecera(ByVal IdKardex As Object, Optional ByVal Numero_Documento As Object = Nothing, Optional ByVal Codigo_Documento As Object = Nothing) As Kardex_BE
+        Dim dt As DataTable
+        If Codigo_Documento Is Nothing Then
+            dt = Datos.Tabla(Cabecera & " AND a.idkardex = @id", "@id", Id(IdKardex))
+        Else
+            dt = Datos.Tabla(Cabecera & " AND a.numero_serie = @s AND a.numero_documento = @n AND a.codigo_documento = @doc ORDER BY a.idkardex DESC",
+                             "@s", Id(IdKardex), "@n", Id(Numero_Documento), "@doc", CStr(Codigo_Documento))
+        End If
+        Return Llenar(dt)
+    End Function
+
+    Public Shared Function Obtener_Cabecera_Por_Dia(ByVal Numero_Serie As Object, ByVal Numero_Documento As Object, ByVal Codigo_Documento As Object, ByVal Dia As Object) As Kardex_BE
+        Dim f = Fecha(Dia, Today).Date
+        Return Llenar(Datos.Tabla(Cabecera & " AND a.numero_serie = @s AND a.numero_documento = @n AND a.codigo_documento = @doc AND a.fecha >= @f AND a.fecha < @f2",
+                                  "@s", Id(Numero_Serie), "@n", Id(Numero_Documento), "@doc", CStr(Codigo_Documento), "@f", f, "@f2", f.AddDays(1)))
+    End Function
+
+    Private Shared Function Llenar(dt As DataTable) As Kardex_BE
+        If dt.Rows.Count = 0 Then Return Nothing
+        Dim BE = Datos.Llenar(dt.Rows(0), New Kardex_BE)
+        BE.Detalles = New List(Of Kardex_BE.DetalleBE)
+        For Each r As DataRow In Datos.Tabla(Detalle & " AND d.idkardex = @id ORDER BY d.secuencia", "@id", BE.IdKardex).Rows
+            BE.Detalles.Add(Datos.Llenar(r, New Kardex_BE.DetalleBE))
+        Next
+        Return BE
+    End Function
+
+    Public Shared Function Obtener_IdAuditoria(ByVal IdKardex As Object) As Integer
+        Return Id(Datos.Escalar("SELECT idauditoria FROM kardex WHERE idkardex = @id", "@id", Id(IdKardex)))
+    End Function
+
+    ''' <summary>Entry or exit of E/S per the movement; when the document is an exit with a movement whose entrada_salida is E, it is an entry.</summary>
+    Private Shared Function Tipo(l As Datos.Lote, BE As Kardex_BE) As String
+        If BE.Tipo_movimiento = "E" OrElse BE.Tipo_movimiento = "S" Then Return BE.Tipo_movimiento
+        Dim es = CStr(If(l.Escalar("SELECT entrada_salida FROM almacen_movimiento WHERE idmovimiento = @m", "@m", BE.IdMovimiento), ""))
+        If es <> "" Then Return es
+        Return If(BE.Codigo_Documento = "007" OrElse BE.Codigo_Documento = "040" OrElse BE.Codigo_Documento = "035", "E", "S")
+    End Function
+
+    ''' <summary>Writes the document and its lines in the lote; numbers it from the warehouse's counter when it has no number.</summary>
+    Friend Shared Function Grabar(l As Datos.Lote, BE As Kardex_BE, Optional Auditar As Boolean = True) As Integer
+        BE.Tipo_movimiento = Tipo(l, BE)
+        If BE.Numero_Documento = 0 Then
+            Dim col = If(BE.Tipo_movimiento = "E", "num_ingreso", "num_salida")
+            l.Ejecutar("UPDATE almacen SET " & col & " = COALESCE(" & col & ", 0) + 1 WHERE idalmacen = @a", "@a", BE.IdAlmacen)
+            BE.Numero_Documento = Id(l.Escalar("SELECT " & col & " FROM almacen WHERE idalmacen = @a", "@a", BE.IdAlmacen))
+        End If
+        If BE.Fecha.Year < 1753 Then BE.Fecha = Now
+        If String.IsNullOrEmpty(BE.Codigo_Estado) Then BE.Codigo_Estado = "01"
+        If Auditar Then BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "CREACION")
+        BE.IdKardex = l.Insertar("INSERT INTO kardex (idempresa, idalmacen, codigo_documento, numero_serie, numero_documento, fecha, fecha_traslado, idmovimiento, " &
+            "tipo_movimiento, tipo_persona, idpersona, nombre, codigo_moneda, tipo_cambio_almacen, idalmacen_origen, idalmacen_destino, idkardex_referencia, " &
+            "idkardex_origen, idkardex_consignacion, idtransaccion, idreposicion, idtransformacion, idinventario, idvendedor, idobra, idot, codigo_transportista, " &
+            "direccion_entrega, codigo_documento_factura, numero_documento_factura, flag_consignacion, folio, glosa, codigo_estado, usuario_creador, idauditoria) VALUES " &
+            "(COALESCE(NULLIF(@idempresa, 0), @emp), @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, @Fecha, @Fecha_traslado, @IdMovimiento, " &
+            "@Tipo_movimiento, @Tipo_Persona, @IdPersona, @Nombre, @Codigo_Moneda, @Tipo_Cambio_Almacen, NULLIF(@idalmacen_origen, 0), NULLIF(@Idalmacen_destino, 0), " &
+            "NULLIF(@ref, 0), NULLIF(@Idkardex_origen, 0), NULLIF(@Idkardex_consignacion, 0), NULLIF(@Idtransaccion, 0), NULLIF(@idreposicion, 0), " &
+            "NULLIF(@Idtransformacion, 0), NULLIF(@Idinventario, 0), NULLIF(@Idvendedor, 0), NULLIF(@Idobra, 0), NULLIF(@IDOT, 0), @Codigo_Transportista, " &
+            "@Direccion_entrega, @Codigo_Documento_Factura, @Numero_Documento_Factura, COALESCE(@Flag_consignacion, 'N'), @folio, @Glosa, @Codigo_Estado, @u, @IdAuditoria)",
+            Datos.DeBE(BE, "@emp", Datos.IdEmpresa(), "@u", Datos.Usuario(), "@ref", 0))
+        Dim n = 0
+        For Each d In If(BE.Detalles, New List(Of Kardex_BE.DetalleBE))
+            n += 1
+            l.Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, precio_unitario, costo_movimiento, costo_movimientod, " &
+                "precio_venta, importe_total, idorden, idrequerimiento, idsolicitud, idpedido, idseparacion, idkardex_referencia, idmaquinaria, partida, numero_lote, " &
+                "glosa_detalle, codigo_estado) VALUES (@k, @n, @Codigo_Producto, @Codigo_UniMed, @Cantidad, @Precio_Unitario, @Costo_Movimiento, @Costo_MovimientoD, " &
+                "@Precio_venta, @Importe_total, NULLIF(@IdOrden, 0), NULLIF(@IdRequerimiento, 0), NULLIF(@Idsolicitud, 0), NULLIF(@idpedido, 0), NULLIF(@Idseparacion, 0), " &
+                "NULLIF(@Idkardex_referencia, 0), NULLIF(@Idmaquinaria, 0), @Partida, @numero_lote, @Glosa_detalle, COALESCE(@Codigo_Estado, '01'))",
+                Datos.DeBE(d, "@k", BE.IdKardex, "@n", If(d.Secuencia > 0, d.Secuencia, n)))
+        Next
+        Return BE.IdKardex
+    End Function
+
+    ''' <summary>Saves the document; BEMovInverso, when given, is the opposite document of a transfer (the entry into the destination),
+    ''' saved with the same lines and linked to it; BE_Req, when given, gets the quantities served; EnvioMQ (an EnviarColaMQ of 008),
+    ''' when given, sends the document to the queue. Returns the new idkardex (0 when nothing was saved).</summary>
+    Public Shared Function Nuevo(ByVal BE As Kardex_BE, ByVal BEMovInverso As Kardex_BE, ByVal BEVou As Voucher_BE, ByVal BE_Req As Requerimiento_Kardex_BE, ByVal EnvioMQ As Object) As Integer
+        Using l As New Datos.Lote()
+            Grabar(l, BE)
+            If BEMovInverso IsNot Nothing Then
+                If BEMovInverso.Detalles Is Nothing OrElse BEMovInverso.Detalles.Count = 0 Then BEMovInverso.Detalles = BE.Detalles
+                BEMovInverso.IdKardex = 0
+                Grabar(l, BEMovInverso)
+                l.Ejecutar("UPDATE kardex SET idkardex_referencia = @o WHERE idkardex = @i", "@o", BE.IdKardex, "@i", BEMovInverso.IdKardex)
+                l.Ejecutar("UPDATE kardex SET idkardex_destino = @i WHERE idkardex = @o", "@o", BE.IdKardex, "@i", BEMovInverso.IdKardex)
+                BE.Idkardex_destino = BEMovInverso.IdKardex
+            End If
+            If BE_Req IsNot Nothing AndAlso BE_Req.IdRequerimiento > 0 Then Requerimiento_Kardex_BL.Atender(l, BE_Req.IdRequerimiento, BE)
+            If BEVou IsNot Nothing Then l.Ejecutar("UPDATE kardex SET flag_voucher = 'S' WHERE idkardex = @k", "@k", BE.IdKardex)
+            l.Confirmar()
+        End Using
+        If EnvioMQ IsNot Nothing Then EnviarColasRabbitLog(BE.IdKardex)
+        Return BE.IdKardex
+    End Function
+
+    ''' <summary>Replaces the document's header and lines (and those of its opposite document when given).</summary>
+    Public Shared Function Actualiza(ByVal BE As Kardex_BE, ByVal BEMovInverso As Kardex_BE, ByVal BEVou As Voucher_BE) As Boolean
+        Using l As New Datos.Lote()
+            Reemplazar(l, BE)
+            If BEMovInverso IsNot Nothing AndAlso BEMovInverso.IdKardex > 0 Then
+                If BEMovInverso.Detalles Is Nothing OrElse BEMovInverso.Detalles.Count = 0 Then BEMovInverso.Detalles = BE.Detalles
+                Reemplazar(l, BEMovInverso)
+            End If
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
+    Private Shared Sub Reemplazar(l As Datos.Lote, BE As Kardex_BE)
+        Dim idk = BE.IdKardex, aud = l.Auditar(BE.IdAuditoria, "MODIFICACION")
+        Dim viejo = l.Tabla("SELECT numero_documento, tipo_movimiento FROM kardex WHERE idkardex = @k", "@k", idk)
+        If viejo.Rows.Count = 0 Then Return
+        l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", idk)
+        l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", idk)
+        BE.IdAuditoria = aud
+        If BE.Numero_Documento = 0 Then BE.Numero_Documento = Id(viejo.Rows(0)("numero_documento"))
+        Grabar(l, BE, False)
+        l.Ejecutar("UPDATE detalle_kardex SET idkardex = @id WHERE idkardex = @n", "@id", idk, "@n", BE.IdKardex)
+        l.Ejecutar("UPDATE kardex SET idkardex = @id WHERE idkardex = @n", "@id", idk, "@n", BE.IdKardex)
+        BE.IdKardex = idk
+    End Sub
+
+    Public Shared Function ActualizaCabecera(ByVal BE As Kardex_BE) As Boolean
+        BE.IdAuditoria = Datos.Auditar(BE.IdAuditoria, "MODIFICACION")
+        Return Datos.Ejecutar("UPDATE kardex SET fecha = COALESCE(@Fecha, fecha), fecha_traslado = @Fecha_traslado, numero_serie = @Numero_Serie, numero_documento = @Numero_Documento, " &
+            "idpersona = @IdPersona, nombre = @Nombre, direccion_entrega = @Direccion_entrega, codigo_transportista = @Codigo_Transportista, glosa = @Glosa, idauditoria = @IdAuditoria " &
+            "WHERE idkardex = @IdKardex", Datos.DeBE(BE)) > 0
+    End Function
+
+    Public Shared Function ActualizaDocumentoReferencia(ByVal BE As Kardex_BE) As Boolean
+        Return Datos.Ejecutar("UPDATE kardex SET codigo_documento_factura = @Codigo_Documento_Factura, numero_documento_factura = @Numero_Documento_Factura WHERE idkardex = @IdKardex",
+                              Datos.DeBE(BE)) > 0
+    End Function
+
+    Public Shared Function convertirAGuiaRemision(ByVal BE As Kardex_BE) As Boolean
+        BE.IdAuditoria = Datos.Auditar(Obtener_IdAuditoria(BE.IdKardex), "MODIFICACION", "CONVERTIDO A GUIA DE REMISION")
+        Return Datos.Ejecutar("UPDATE kardex SET codigo_documento = '005', numero_serie = @Numero_Serie, numero_documento = @Numero_Documento, fecha_traslado = @Fecha_traslado, " &
+            "codigo_transportista = @Codigo_Transportista, direccion_entrega = @Direccion_entrega, idauditoria = @IdAuditoria WHERE idkardex = @IdKardex", Datos.DeBE(BE)) > 0
+    End Function
+
+    Public Shared Function buscaDocumento(ByVal BE As Kardex_BE) As DataTable
+        Return Datos.Tabla(Cabecera & " AND a.codigo_documento = @Codigo_Documento AND a.numero_serie = @Numero_Serie AND a.numero_documento = @Numero_Documento " &
+                           "AND (@IdAlmacen = 0 OR a.idalmacen = @IdAlmacen)", Datos.DeBE(BE))
+    End Function
+
+    ''' <summary>Annuls the document (state 05) and the documents made from it (its opposite entry).</summary>
+    Public Shared Function Anula(ByVal IdKardex As Object, ByVal IdAuditoria As Object, ByVal Documento As Object, ByVal IdAlmacen As Object, ByVal IdVoucher As Object) As Boolean
+        Dim aud = Datos.Auditar(Id(IdAuditoria), "ANULACION", CStr(If(Documento, "")))
+        Return Datos.Ejecutar("UPDATE kardex SET codigo_estado = '05', idauditoria = @aud WHERE idkardex = @k AND codigo_estado <> '05'", "@k", Id(IdKardex), "@aud", aud) > 0
+    End Function
+
+    Public Shared Function EliminaDocumento(ByVal IdKardex As Object) As Boolean
+        Using l As New Datos.Lote()
+            l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", Id(IdKardex))
+            Dim n = l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", Id(IdKardex))
+            l.Confirmar()
+            Return n > 0
+        End Using
+    End Function
+
+    Public Shared Function eliminaDetalles(ByVal IdKardex As Object) As Boolean
+        Return Datos.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", Id(IdKardex)) >= 0
+    End Function
+
+    ''' <summary>Receives a document sent to the warehouse (a transfer in transit): flag_recepcionado S with the observation.</summary>
+    Public Shared Function Recepciona(ByVal IdKardex As Object, ByVal IdAuditoria As Object, ByVal Obs As Object) As Boolean
+        Dim aud = Datos.Auditar(Id(IdAuditoria), "RECEPCION", CStr(If(Obs, "")))
+        Return Datos.Ejecutar("UPDATE kardex SET flag_recepcionado = 'S', obs_recepcionado = @o, codigo_estado = CASE WHEN codigo_estado = '09' THEN '10' ELSE codigo_estado END, " &
+                              "idauditoria = @aud WHERE idkardex = @k", "@k", Id(IdKardex), "@o", CStr(If(Obs, "")), "@aud", aud) > 0
+    End Function
+
+    Public Shared Function Listar_Todos_Cabecera(ByVal IdAlmacen As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
+        Return Datos.Tabla(Cabecera & " AND (@a = 0 OR a.idalmacen = @a) AND a.fecha >= @d AND a.fecha < @h" & Datos.Filtro(Filtro) & " ORDER BY a.fecha DESC, a.idkardex DESC",
+                           "@a", Id(IdAlmacen), "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
+    End Function
+
+    ''' <summary>The same list for the documents other systems print (guides): their external folio and print flag.</summary>
+    Public Shared Function Listar_Todos_Cabecera_Externo(ByVal IdAlmacen As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
+        Return Listar_Todos_Cabecera(IdAlmacen, Desde, Hasta, Filtro)
+    End Function
+
+    Public Shared Function ListaGuiasCorporativo(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
+        Return Datos.Tabla(Cabecera & " AND a.codigo_documento = '005' AND a.fecha >= @d AND a.fecha < @h" & Datos.Filtro(Filtro) & " ORDER BY a.fecha DESC",
+                           "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
+    End Function
+
+    Public Shared Function Actualiza_Folio_Externo(ByVal IdKardex As Object, ByVal Folio As Object) As Boolean
+        Return Datos.Ejecutar("UPDATE kardex SET folio = @f WHERE idkardex = @k", "@k", Id(IdKardex), "@f", CStr(If(Folio, ""))) > 0
+    End Function
+
+    Public Shared Function Actualiza_Imprimir_Externo(ByVal IdKardex As Object) As Boolean
+        Return Datos.Ejecutar("UPDATE kardex SET flag_impreso = 'S' WHERE idkardex = @k", "@k", Id(IdKardex)) > 0
+    End Function
+
+    ''' <summary>Stock of each product in the warehouse: R (real, all documents) or D (available: less the active separations).</summary>
+    Public Function StockActual(Optional ByVal TipoStock As Object = "R", Optional ByVal IdAlmacen As Object = 0) As DataTable
+        Return Datos.Tabla("SELECT d.codigo_producto, k.idalmacen, " & Stock & " - CASE WHEN @t = 'D' THEN COALESCE((SELECT SUM(s.cantidad) FROM separacion_stock_detalle s " &
+            "JOIN separacion_stock c ON c.idseparacion = s.idseparacion WHERE c.codigo_estado = '01' AND s.codigo_producto = d.codigo_producto AND c.idalmacen = k.idalmacen), 0) ELSE 0 END AS stock " &
+            Movs & " AND (@a = 0 OR k.idalmacen = @a) GROUP BY d.codigo_producto, k.idalmacen", "@t", CStr(If(TipoStock, "R")), "@a", Id(IdAlmacen))
+    End Function
+
+    Public Shared Function buscarStock(ByVal Codigo_Producto As Object, ByVal IdAlmacen As Object) As Decimal
+        Return StockA(Codigo_Producto, IdAlmacen)
+    End Function
+
+    ''' <summary>Stock less the quantities in active separations of the warehouse.</summary>
+    Public Shared Function buscarStockDisponible(ByVal Codigo_Producto As Object, ByVal IdAlmacen As Object) As Decimal
+        Return StockA(Codigo_Producto, IdAlmacen) - SeparacionStock_BL.Separado(Codigo_Producto, IdAlmacen)
+    End Function
+
+    ''' <summary>Stock of the product in every warehouse (only those with stock when SoloConStock).</summary>
+    Public Shared Function buscarStockPorEmpresa(ByVal Codigo_Producto As Object, ByVal SoloConStock As Object) As DataTable
+        Return Datos.Tabla("SELECT al.idempresa, al.idalmacen, al.almacen, COALESCE(x.stock, 0) AS stock FROM almacen al LEFT JOIN (SELECT k.idalmacen, " & Stock & " AS stock " &
+            Movs & " AND d.codigo_producto = @p GROUP BY k.idalmacen) x ON x.idalmacen = al.idalmacen WHERE al.codigo_estado = '01' AND (@s = 0 OR COALESCE(x.stock, 0) <> 0) " &
+            "ORDER BY al.almacen", "@p", CStr(If(Codigo_Producto, "")), "@s", If(CBool(If(SoloConStock, False)), 1, 0))
+    End Function
+
+    Public Shared Function buscarCostoPorProducto(ByVal Codigo_Producto As Object, ByVal IdAlmacen As Object) As Decimal
+        Return Costo(Codigo_Producto, IdAlmacen)
+    End Function
+
+    Public Shared Function buscarCostoPorProductoMoneda(ByVal Codigo_Producto As Object, ByVal IdAlmacen As Object, ByVal Codigo_Moneda As Object) As Decimal
+        Return Costo(Codigo_Producto, IdAlmacen, Codigo_Moneda)
+    End Function
+
+    Public Shared Function maximoNroDocumento(ByVal Codigo_Documento As Object, ByVal Numero_Serie As Object, ByVal IdEmpresa As Object) As Integer
+        Return Id(Datos.Escalar("SELECT MAX(numero_documento) FROM kardex WHERE codigo_documento = @doc AND numero_serie = @s AND (@e = 0 OR idempresa = @e)",
+                                "@doc", CStr(Codigo_Documento), "@s", Id(Numero_Serie), "@e", Id(IdEmpresa)))
+    End Function
+
+    Public Shared Function Contar_Registro(ByVal IdMovimiento As Object) As Integer
+        Return Id(Datos.Escalar("SELECT COUNT(*) FROM kardex WHERE idmovimiento = @m", "@m", Id(IdMovimiento)))
+    End Function
+
+    ''' <summary>Lines of the sale document's warehouse exits (kardex whose idtransaccion is the sale).</summary>
+    Public Shared Function traerDetallePorDocVenta(ByVal IdTransaccion As Object) As DataTable
+        Return Datos.Tabla(Detalle & " AND k.idtransaccion = @t AND k.codigo_estado <> '05' ORDER BY d.idkardex, d.secuencia", "@t", Id(IdTransaccion))
+    End Function
+
+    Public Shared Function ItemsFacturadosPorIDKardex(ByVal IdKardex As Object) As DataTable
+        Return Datos.Tabla("SELECT d.codigo_producto, d.cantidad, d.cantidad_facturada, d.cantidad - d.cantidad_facturada AS saldo FROM detalle_kardex d WHERE d.idkardex = @k ORDER BY d.secuencia",
+                           "@k", Id(IdKardex))
+    End Function
+
+    ''' <summary>Exits (guides) with quantities not yet invoiced; Filtro is given SQL over the header (alias a).</summary>
+    Public Shared Function salidasPorFacturar(ByVal IdAlmacen As Object, ByVal Filtro As Object) As DataTable
+        Return Datos.Tabla(Cabecera & " AND a.tipo_movimiento = 'S' AND a.codigo_estado <> '05' AND (@a = 0 OR a.idalmacen = @a) AND EXISTS (SELECT 1 FROM detalle_kardex x " &
+                           "WHERE x.idkardex = a.idkardex AND x.cantidad > x.cantidad_facturada)" & Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
+    End Function
+
+    Public Shared Function salidasPorFacturarMayorista(ByVal IdAlmacen As Object, ByVal Filtro As Object) As DataTable
+        Return salidasPorFacturar(IdAlmacen, Filtro)
+    End Function
+
+    ''' <summary>Marks the lines of the purchase order's entries as served: each order line's cantidad_atendida is the quantity received.</summary>
+    Public Shared Function actualizaAtencionOC(ByVal IdOrden As Object) As Boolean
+        Return Datos.Ejecutar("UPDATE compras_orden_detalle SET cantidad_atendida = COALESCE((SELECT SUM(d.cantidad) " & Movs & " AND k.tipo_movimiento = 'E' " &
+            "AND d.idorden = compras_orden_detalle.idorden AND d.codigo_producto = compras_orden_detalle.codigo_producto), 0) WHERE idorden = @o", "@o", Id(IdOrden)) >= 0
+    End Function
+
+    ''' <summary>A consignment document: a document whose movement is a consignment.</summary>
+    Public Shared Function NuevaConsignacion(ByVal BE As Kardex_BE) As Integer
+        BE.Flag_consignacion = "S"
+        Return Nuevo(BE, Nothing, Nothing, Nothing, Nothing)
+    End Function
+
+    Public Shared Function ActualizaConsignacion(ByVal BE As Kardex_BE) As Boolean
+        BE.Flag_consignacion = "S"
+        Return Actualiza(BE, Nothing, Nothing)
+    End Function
+
+    ''' <summary>Links the consignment lines given (idkardex, secuencia, idkardex_referencia) to the documents that settled them.</summary>
+    Public Shared Function actualizaReferenciaConsignacion(ByVal Tabla As DataTable) As Boolean
+        Using l As New Datos.Lote()
+            For Each r As DataRow In Tabla.Rows
+                l.Ejecutar("UPDATE detalle_kardex SET idkardex_referencia = @ref WHERE idkardex = @k AND (@s = 0 OR secuencia = @s)", "@k", Id(r("idkardex")),
+                           "@s", If(Tabla.Columns.Contains("secuencia"), Id(r("secuencia")), 0), "@ref", If(Tabla.Columns.Contains("idkardex_referencia"), Id(r("idkardex_referencia")), 0))
+            Next
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
+    Public Shared Function traerDetallesConsignacionPorIdGuia(ByVal IdKardex As Object, ByVal IdAlmacen As Object) As DataTable
+        Return Datos.Tabla(Detalle & " AND d.idkardex_referencia = @k AND (@a = 0 OR k.idalmacen = @a) AND k.codigo_estado <> '05' ORDER BY d.idkardex, d.secuencia",
+                           "@k", Id(IdKardex), "@a", Id(IdAlmacen))
+    End Function
+
+    ''' <summary>Consignment lines of the customer still pending (consigned less invoiced and returned): cantidad is what is pending;
+    ''' Filtro is given SQL over the document (alias f).</summary>
+    Public Shared Function traerDetallePorCliente(ByVal IdPersona As Object, ByVal Filtro As Object) As DataTable
+        Return Datos.Tabla("SELECT d.idkardex, d.secuencia, f.idalmacen, f.fecha AS fecha_emision, CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS documento, " &
+            "CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS guia_remision, f.nombre AS persona, f.codigo_moneda, d.codigo_producto, p.producto, " &
+            "d.codigo_unimed, d.cantidad - d.cantidad_facturada - d.cantidad_devuelta AS cantidad, d.cantidad_devuelta, d.cantidad_facturada, d.precio_unitario, d.costo_movimiento AS costo_unit_soles, " &
+            "d.costo_movimientod AS costo_unit_dolares, 0 AS porc_descuento, d.importe_total FROM kardex f JOIN detalle_kardex d ON d.idkardex = f.idkardex " &
+            "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE f.idpersona = @p AND f.flag_consignacion = 'S' AND f.tipo_movimiento = 'S' AND f.codigo_estado <> '05'" &
+            Datos.Filtro(Filtro) & " ORDER BY f.fecha, d.idkardex, d.secuencia", "@p", Id(IdPersona))
+    End Function
+
+    ''' <summary>Settles consigned lines with the document just made from them: each line of Kardex names (Idkardex) the consignment exit it
+    ''' comes from; with a sale (IdTransaccion) its quantity is invoiced, otherwise (a return, document IdKardex) it is returned.</summary>
+    Public Shared Sub movimientoKardex(ByVal Kardex As Kardex_BE, ByVal IdKardex As Object, ByVal IdTransaccion As Object)
+        If Kardex Is Nothing OrElse Kardex.Detalles Is Nothing Then Return
+        Dim col = If(Id(IdTransaccion) > 0, "cantidad_facturada", "cantidad_devuelta")
+        Using l As New Datos.Lote()
+            For Each d In Kardex.Detalles
+                If d.Idkardex <= 0 Then Continue For
+                l.Ejecutar("UPDATE detalle_kardex SET " & col & " = " & col & " + @c, idkardex_referencia = COALESCE(NULLIF(@ref, 0), idkardex_referencia) " &
+                           "WHERE idkardex = @k AND codigo_producto = @p", "@c", d.Cantidad, "@ref", Id(IdKardex), "@k", d.Idkardex, "@p", d.Codigo_Producto)
+            Next
+            l.Confirmar()
+        End Using
+    End Sub
+
+    Public Shared Function Listar_Rotulo(ByVal IdKardex As Object, ByVal Filtro As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idkardex, a.nombre, a.direccion_entrega, CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, " &
+                           "al.almacen, (SELECT SUM(d.cantidad) FROM detalle_kardex d WHERE d.idkardex = a.idkardex) AS cantidad FROM kardex a LEFT JOIN almacen al ON al.idalmacen = a.idalmacen " &
+                           "WHERE a.idkardex = @k" & Datos.Filtro(Filtro), "@k", Id(IdKardex))
+    End Function
+
+    ''' <summary>Samples (consignment exits) sent to a customer in the dates.</summary>
+    Public Shared Function Listar_Muestra(ByVal IdPersona As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal IdAlmacen As Object) As DataTable
+        Return Datos.Tabla(Cabecera & " AND a.flag_consignacion = 'S' AND a.tipo_movimiento = 'S' AND (@p = 0 OR a.idpersona = @p) AND (@a = 0 OR a.idalmacen = @a) " &
+                           "AND a.fecha >= @d AND a.fecha < @h ORDER BY a.fecha", "@p", Id(IdPersona), "@a", Id(IdAlmacen),
+                           "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
+    End Function
+
+    Public Shared Function Detalle_Muestra(ByVal IdPersona As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal IdAlmacen As Object) As DataTable
+        Return Datos.Tabla(Detalle & " AND k.flag_consignacion = 'S' AND k.tipo_movimiento = 'S' AND k.codigo_estado <> '05' AND (@p = 0 OR k.idpersona = @p) " &
+                           "AND (@a = 0 OR k.idalmacen = @a) AND k.fecha >= @d AND k.fecha < @h ORDER BY k.fecha", "@p", Id(IdPersona), "@a", Id(IdAlmacen),
+                           "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
+    End Function
+
+    ''' <summary>Warehouse requirements of the dates with what was requested and served.</summary>
+    Public Shared Function Listar_Analisis_RQ(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Return Datos.Tabla("SELECT r.idrequerimiento, r.numero_documento, r.fecha_requerimiento, al.almacen, d.codigo_producto, p.producto, d.cantidad, d.cantidad_atendida, " &
+            "d.cantidad - d.cantidad_atendida AS pendiente FROM requerimiento_kardex r JOIN requerimiento_kardex_detalle d ON d.idrequerimiento = r.idrequerimiento " &
+            "LEFT JOIN almacen al ON al.idalmacen = r.idalmacen LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
+            "WHERE r.codigo_estado <> '05' AND r.fecha_requerimiento >= @d AND r.fecha_requerimiento < @h ORDER BY r.fecha_requerimiento",
+            "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
+    End Function
+
+    ''' <summary>Products with stock and no exit in the dates (obsolete), with their last movement.</summary>
+    Public Shared Function Listar_Obsolescencia(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Return Datos.Tabla("SELECT k.idalmacen, al.almacen, d.codigo_producto, p.producto, " & Stock & " AS stock, MAX(k.fecha) AS ultimo_movimiento FROM kardex k " &
+            "JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN almacen al ON al.idalmacen = k.idalmacen LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
+            "WHERE k.codigo_estado <> '05' GROUP BY k.idalmacen, al.almacen, d.codigo_producto, p.producto HAVING " & Stock & " > 0 AND NOT EXISTS (SELECT 1 FROM kardex k2 " &
+            "JOIN detalle_kardex d2 ON d2.idkardex = k2.idkardex WHERE k2.idalmacen = k.idalmacen AND d2.codigo_producto = d.codigo_producto AND k2.tipo_movimiento = 'S' " &
+            "AND k2.codigo_estado <> '05' AND k2.fecha >= @d AND k2.fecha < @h) ORDER BY al.almacen, p.producto",
+            "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
+    End Function
+
+    ''' <summary>Exits of the distribution order (kardex.idorden) against what came back, per product.</summary>
+    Public Shared Function analisisLiquidacionPorOD(ByVal IdOrden As Object, ByVal Filtro As Object) As DataTable
+        Return Datos.Tabla("SELECT k.idorden, d.codigo_producto, p.producto, SUM(CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END) AS despachado, " &
+            "SUM(CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END) AS devuelto, SUM(CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE -d.cantidad END) AS liquidado " &
+            "FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE k.codigo_estado <> '05' " &
+            "AND (@o = 0 OR k.idorden = @o)" & Datos.Filtro(Filtro) & " GROUP BY k.idorden, d.codigo_producto, p.producto ORDER BY k.idorden, p.producto", "@o", Id(IdOrden))
+    End Function
+
+    Public Shared Function liquidacionDevoluciones(ByVal IdOrden As Object) As DataTable
+        Return Datos.Tabla(Detalle & " AND k.idorden = @o AND k.tipo_movimiento = 'E' AND k.codigo_estado <> '05' ORDER BY k.fecha, d.secuencia", "@o", Id(IdOrden))
+    End Function
+
+    ''' <summary>Exits charged to the work order (kardex.idot), valued at their cost.</summary>
+    Public Shared Function traerConsumosPorOT(ByVal IdOT As Object) As DataTable
+        Return Datos.Tabla("SELECT d.codigo_producto, p.producto, d.cantidad, d.costo_movimiento, d.cantidad * d.costo_movimiento AS importe, k.fecha, k.idkardex FROM kardex k " &
+            "JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE k.idot = @ot AND k.tipo_movimiento = 'S' " &
+            "AND k.codigo_estado <> '05' ORDER BY k.fecha", "@ot", Id(IdOT))
+    End Function
+
+    ''' <summary>Copies the import's unit costs (TB: idkardex, codigo_producto, costo_unitario_soles, costo_unitario_dolares) onto the entry lines.</summary>
+    Public Shared Function recalculaCostosPorImportacion(ByVal TB As DataTable, ByVal IdAuditoria As Object) As Boolean
+        Using l As New Datos.Lote()
+            For Each r As DataRow In TB.Rows
+                l.Ejecutar("UPDATE detalle_kardex SET costo_movimiento = @s, costo_movimientod = @d WHERE idkardex = @k AND codigo_producto = @p",
+                           "@k", Id(r("idkardex")), "@p", CStr(r("codigo_producto")), "@s", CDec(Val(If(TB.Columns.Contains("costo_unitario_soles"), r("costo_unitario_soles"), 0).ToString())),
+                           "@d", CDec(Val(If(TB.Columns.Contains("costo_unitario_dolares"), r("costo_unitario_dolares"), 0).ToString())))
+            Next
+            l.Auditar(Id(IdAuditoria), "MODIFICACION", "RECALCULO DE COSTOS POR IMPORTACION")
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
+    ''' <summary>Marks the document as having its accounting entry (flag_voucher S) when its movement generates one.</summary>
+    Public Shared Function Genera_Voucher_Contable_Kardex_Movimiento(ByVal IdKardex As Object) As Boolean
+        Return Datos.Ejecutar("UPDATE kardex SET flag_voucher = 'S' WHERE idkardex = @k AND idmovimiento IN (SELECT idmovimiento FROM almacen_movimiento " &
+                              "WHERE flag_genera_voucher_contable = 'S' OR flag_asiento_consumo = 'S')", "@k", Id(IdKardex)) > 0
+    End Function
+
+    ''' <summary>Transfer of a replenishment: an exit from the origin and its entry into the destination, with the replenishment's lines.</summary>
+    Public Shared Function GenerarTransferencia(ByVal E_C As ReposicionesCabecera_BE, ByVal Lista_Detalle As List(Of ReposicionesDetalle_BE)) As Boolean
+        Dim mov = Datos.Tabla("SELECT idmovimiento, idmovimiento_inverso FROM almacen_movimiento WHERE flag_transferencia = 'S' AND entrada_salida = 'S' AND codigo_estado = '01' ORDER BY idmovimiento")
+        If mov.Rows.Count = 0 Then Return False
+        Dim s As New Kardex_BE With {.IdAlmacen = E_C.IdAlmacen_Origen, .Idalmacen_destino = E_C.IdAlmacen_Destino, .Codigo_Documento = "005", .Fecha = Now,
+            .IdMovimiento = Id(mov.Rows(0)("idmovimiento")), .Tipo_movimiento = "S", .idreposicion = E_C.IdReposicion, .idempresa = E_C.IdEmpresa, .Glosa = E_C.Glosa,
+            .Detalles = New List(Of Kardex_BE.DetalleBE)}
+        For Each d In Lista_Detalle
+            s.Detalles.Add(New Kardex_BE.DetalleBE With {.Codigo_Producto = d.Codigo_Producto, .Cantidad = d.Cantidad, .Precio_Unitario = d.Precio_Unitario})
+        Next
+        Dim e As New Kardex_BE With {.IdAlmacen = E_C.IdAlmacen_Destino, .idalmacen_origen = E_C.IdAlmacen_Origen, .Codigo_Documento = "007", .Fecha = Now,
+            .IdMovimiento = Id(mov.Rows(0)("idmovimiento_inverso")), .Tipo_movimiento = "E", .idreposicion = E_C.IdReposicion, .idempresa = E_C.IdEmpresa, .Glosa = E_C.Glosa}
+        Return Nuevo(s, e, Nothing, Nothing, Nothing) > 0
+    End Function
+
+    ''' <summary>Queues the document (header and lines, as XML) for the broker: a pending message (estado 09, idqueue 2) in QUEUE_MQ.</summary>
+    Public Shared Sub EnviarColasRabbitLog(ByVal IdKardex As Object)
+        Dim ds As New DataSet("kardex")
+        ds.Tables.Add(Datos.Tabla(Cabecera & " AND a.idkardex = @k", "@k", Id(IdKardex))) : ds.Tables(0).TableName = "cabecera"
+        ds.Tables.Add(Listar_Todos_Detalles(IdKardex, 0)) : ds.Tables(1).TableName = "detalle"
+        Encolar("KARDEX", ds.GetXml(), CStr(Id(IdKardex)))
+        Datos.Ejecutar("UPDATE kardex SET flag_enviado_cola = 'S' WHERE idkardex = @k", "@k", Id(IdKardex))
+    End Sub
+
+    Friend Shared Sub Encolar(Cola As String, Texto As String, Llave As String)
+        Datos.Ejecutar("INSERT INTO torberio_queue.dbo.QUEUE_MQ (queue, fecha, txt, idqueue, estado, IDORDER, tipo, MAQUINA) VALUES (@q, CURRENT_TIMESTAMP, @t, '2', '09', @k, @q, @m)",
+                       "@q", Cola, "@t", Texto, "@k", Llave, "@m", Environment.MachineName)
+    End Sub
+
+    ''' <summary>Queues the transfer documents of the replenishment (Tipo A: automatic, M: manual) for the broker.</summary>
+    Public Shared Sub EnviarColasRabbitTransferencias(ByVal IdReposicion As Object, ByVal Tipo As Object)
+        For Each r As DataRow In Datos.Tabla("SELECT idkardex FROM kardex WHERE idreposicion = @r AND codigo_estado <> '05'", "@r", Id(IdReposicion)).Rows
+            EnviarColasRabbitLog(r("idkardex"))
+        Next
+    End Sub
+
+    ''' <summary>Documents not yet sent to the queue (the log the queue tray shows, idtxt being the idkardex).</summary>
+    Public Shared Function TraerLogTxtCabecera() As DataTable
+        Return Datos.Tabla("SELECT a.idkardex AS idtxt, a.idkardex, a.fecha, a.codigo_documento, a.numero_serie, a.numero_documento, al.almacen, a.glosa FROM kardex a " &
+                           "LEFT JOIN almacen al ON al.idalmacen = a.idalmacen WHERE a.flag_enviado_cola = 'N' AND a.idreposicion IS NOT NULL AND a.codigo_estado <> '05' ORDER BY a.fecha")
+    End Function
+
+    Public Shared Sub ActualizarLogTxtCabecera(ByVal IdTxt As Object)
+        Datos.Ejecutar("UPDATE kardex SET flag_enviado_cola = 'S' WHERE idkardex = @k", "@k", Id(IdTxt))
+    End Sub
+
+    ''' <summary>Replenishments whose transfer documents are not yet all sent (IDREPOSICION, TIPO).</summary>
+    Public Shared Function ListarReposicionesParaEnviarColas() As DataTable
+        Return Datos.Tabla("SELECT k.idreposicion AS IDREPOSICION, 'A' AS TIPO, MIN(k.fecha) AS FECHA, COUNT(*) AS DOCUMENTOS FROM kardex k WHERE k.idreposicion IS NOT NULL " &
+                           "AND k.flag_enviado_cola = 'N' AND k.codigo_estado <> '05' GROUP BY k.idreposicion ORDER BY k.idreposicion")
+    End Function
+
+    Public Shared Sub ActualizarReposicionesParaEnviarColas(ByVal IdReposicion As Object)
+        Datos.Ejecutar("UPDATE kardex SET flag_enviado_cola = 'S' WHERE idreposicion = @r", "@r", Id(IdReposicion))
+    End Sub
+
+    ''' <summary>The guide's print data set: cabecera (the documents) and detalle (their lines), filled by the screen.</summary>
+    Public Shared Function listaGuiaRemision() As DataSet
+        Dim ds As New DataSet("GuiaRemision")
+        ds.Tables.Add(Datos.Tabla(Cabecera & " AND 1 = 0")) : ds.Tables(0).TableName = "cabecera"
+        ds.Tables.Add(Datos.Tabla(Detalle & " AND 1 = 0")) : ds.Tables(1).TableName = "detalle"
+        Return ds
+    End Function
+
+End Class

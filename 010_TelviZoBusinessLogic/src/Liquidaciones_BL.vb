@@ -1,0 +1,48 @@
+''' <summary>Liquidations of consigned goods (liquidacion_consignacion): a period of a consignee's sales of the company's
+''' goods (liquidacion_consignacion_detalle) to be invoiced at the agreed share (porc_acuerdo).</summary>
+Public Class Liquidaciones_BL
+
+    Public Function traerTodos(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idliquidacion, a.numero, a.descripcion, a.abreviado, a.fecha_inicio, a.fecha_fin, a.idpersona, p.persona, a.codigo_estado, e.estado, a.idauditoria " &
+            "FROM liquidacion_consignacion a LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1" &
+            Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_inicio") & " ORDER BY a.idliquidacion DESC", "@ini", FechaIni, "@fin", FechaFin)
+    End Function
+
+    ''' <summary>The company's liquidations of the period, of a consignee (0: all), with their totals.</summary>
+    Public Function listarLiquidaciones(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal IdEmpresa As Object, ByVal IdPersona As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idliquidacion AS ""IDLIQUIDACION"", 'LIQ-' || CAST(a.numero AS varchar(10)) AS ""DOCUMENTO"", a.fecha_inicio AS ""FECHA"", a.fecha_inicio AS ""FECHAINICIO"", " &
+            "a.fecha_fin AS ""FECHAFIN"", p.persona AS ""PERSONA"", a.codigo_estado AS ""CODIGO_ESTADO"", e.estado AS ""ESTADO"", a.porc_acuerdo AS ""%_ACUERDO"", " &
+            "ROUND(t.venta * a.porc_acuerdo / 100 / 1.18, 2) AS ""SUB_TOTAL_LIQUI"", ROUND(t.venta * a.porc_acuerdo / 100 - t.venta * a.porc_acuerdo / 100 / 1.18, 2) AS ""IGV_LIQUI"", " &
+            "ROUND(t.venta * a.porc_acuerdo / 100, 2) AS ""TOTAL_LIQUI"", a.idauditoria FROM liquidacion_consignacion a LEFT JOIN persona p ON p.idpersona = a.idpersona " &
+            "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado LEFT JOIN (SELECT idliquidacion, SUM(valor_venta) AS venta FROM liquidacion_consignacion_detalle GROUP BY idliquidacion) t " &
+            "ON t.idliquidacion = a.idliquidacion WHERE a.idempresa = @e AND (@p = 0 OR a.idpersona = @p)" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_inicio") &
+            " ORDER BY a.fecha_inicio DESC", "@e", CInt(Val(If(IdEmpresa, 0))), "@p", CInt(Val(If(IdPersona, 0))), "@ini", FechaIni, "@fin", FechaFin)
+    End Function
+
+    Public Function listarLiquidacionesDetalles(ByVal IdLiquidacion As Object) As DataTable
+        Return Datos.Tabla("SELECT d.fecha AS ""FECHA"", d.sucursal AS ""SUCURSAL"", d.codigo_producto AS ""CODIGO_PRODUCTO"", COALESCE(pr.producto, d.descripcion) AS ""PRODUCTO"", " &
+            "d.cantidad AS ""CANTIDAD"", d.valor_venta + d.dscto_total AS ""PVP"", d.dscto_total AS ""DESCUENTO"", ROUND(d.valor_venta / 1.18, 2) AS ""SUB_TOTAL"", " &
+            "d.valor_venta - ROUND(d.valor_venta / 1.18, 2) AS ""IGV"", d.valor_venta AS ""IMPORTE_TOTAL"", a.porc_acuerdo AS ""%_ACUERDO"", CAST(d.tipodoc AS varchar(5)) AS ""TIPO"" " &
+            "FROM liquidacion_consignacion_detalle d JOIN liquidacion_consignacion a ON a.idliquidacion = d.idliquidacion LEFT JOIN producto pr ON pr.codigo_producto = d.codigo_producto " &
+            "WHERE d.idliquidacion = @id ORDER BY d.secuencia", "@id", CInt(Val(If(IdLiquidacion, 0))))
+    End Function
+
+    ''' <summary>Annuls a liquidation not yet invoiced.</summary>
+    Public Function anula(ByVal IdLiquidacion As Object, Optional ByVal IdAuditoria As Object = Nothing) As Boolean
+        Dim id = CInt(Val(If(IdLiquidacion, 0)))
+        If IdAuditoria Is Nothing OrElse IsDBNull(IdAuditoria) Then IdAuditoria = Datos.Escalar("SELECT idauditoria FROM liquidacion_consignacion WHERE idliquidacion = @id", "@id", id)
+        Dim aud = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULACION")
+        Return Datos.Ejecutar("UPDATE liquidacion_consignacion SET codigo_estado = '05', idauditoria = @aud WHERE idliquidacion = @id AND flag_facturado = 'N'", "@aud", aud, "@id", id) > 0
+    End Function
+
+    Public Function eliminar(ByVal IdLiquidacion As Object) As Boolean
+        Using l As New Datos.Lote()
+            Dim id = CInt(Val(If(IdLiquidacion, 0)))
+            l.Ejecutar("DELETE FROM liquidacion_consignacion_detalle WHERE idliquidacion = @id AND EXISTS (SELECT 1 FROM liquidacion_consignacion a WHERE a.idliquidacion = @id AND a.flag_facturado = 'N')", "@id", id)
+            Dim n = l.Ejecutar("DELETE FROM liquidacion_consignacion WHERE idliquidacion = @id AND flag_facturado = 'N'", "@id", id)
+            l.Confirmar()
+            Return n > 0
+        End Using
+    End Function
+
+End Class

@@ -1,0 +1,279 @@
+''' <summary>Customer orders (pedido, pedido_detalle, pedido_movimiento): wholesale and online orders, their approval
+''' (01 active, 29 sent to approval, 25 approved, 05 annulled), the documents and transfers generated from them.</summary>
+Public Class Pedidos_BL
+
+    Friend Const Cabecera As String = "SELECT a.idpedido, a.numero_pedido, a.numero_serie, a.codigo_documento, " &
+        "COALESCE(d.abreviado, 'PED') || '-' || CAST(a.numero_serie AS varchar(5)) || '-' || CAST(a.numero_pedido AS varchar(10)) AS documento, a.fecha, a.fecha_vencimiento, " &
+        "a.idpersona, p.persona, p.numero_identidad AS NUMERO_IDENTIDAD, a.idalmacen, al.almacen, a.codigo_moneda, m.moneda, a.codigo_forpag, f.forma_pago, a.idvendedor, " &
+        "v.vendedor, z.zona, a.idlocal, l.agencia AS local, a.importe_neto, a.importe_descuento, a.importe_impuesto, a.importe_total, a.descuento_importe, a.importe_flete, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total END AS importe_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE 0 END AS importe_dolares, " &
+        "a.porcentaje_impuesto AS igv, a.comentario, a.direccion_entrega, a.orden_cliente, a.codigo_estado, e.estado, a.flag_aprobado, a.fecha_aprobacion, a.usuario_aprobador, " &
+        "a.idecommerce AS IDECOMMERCE, a.idorder AS IDORDER, a.idpedido_tipo AS IDPEDIDO_TIPO, t.descripcion AS tipo, 0 AS IDINTERFACE_PEDIDO, a.idusuario, " &
+        "a.idusuario AS usuario_creacion, a.obs_rechazado, a.idauditoria, (SELECT SUM(x.cantidad) FROM pedido_detalle x WHERE x.idpedido = a.idpedido) AS cantidad " &
+        "FROM pedido a LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN almacen al ON al.idalmacen = a.idalmacen " &
+        "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN forma_pago f ON f.codigo_forpag = a.codigo_forpag " &
+        "LEFT JOIN vendedor v ON v.codigo_vendedor = a.idvendedor LEFT JOIN zona_comercial z ON z.idzona = v.idzona LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
+        "LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN pedido_tipo t ON t.idpedido_tipo = a.idpedido_tipo " &
+        "LEFT JOIN persona_local l ON l.idpersona = a.idpersona AND l.secuencia = a.idlocal WHERE 1 = 1"
+
+    Private Const Detalle As String = "SELECT a.idpedido, a.secuencia, a.codigo_padre, a.codigo_producto, COALESCE(a.producto, pr.producto) AS producto, COALESCE(a.sku_cliente, '') AS sku_cliente, " &
+        "a.cantidad, a.cantidad_atendida, a.cantidad - a.cantidad_atendida AS diferencia, a.precio_unitario, a.precio_bruto, a.precio_publico, a.porcentaje_descuento, a.descuento, " &
+        "a.porcentaje_impuesto, a.importe, a.importe AS importes, a.importe_neto, a.importe_impuesto, a.importe_total, a.flag_inafecto, 'N' AS flag_titulo, 0 AS idoferta, 0 AS precio_titulo, " &
+        "COALESCE(a.obs, '') AS obs, a.flag_gasto_envio, a.codigo_estado, pr.codigo_unimed AS unidad_medida, b.idempresa, b.idsucursal, b.idalmacen, " &
+        "COALESCE((SELECT SUM(s.saldo) FROM almacen_saldo s WHERE s.codigo_producto = a.codigo_producto AND s.idalmacen = b.idalmacen), 0) AS stock " &
+        "FROM pedido_detalle a JOIN pedido b ON b.idpedido = a.idpedido LEFT JOIN producto pr ON pr.codigo_producto = a.codigo_producto"
+
+    ''' <summary>Records the order with its lines and payments; numbers it in its series and leaves its id in BE.IDPEDIDO.</summary>
+    Public Function nuevo(ByVal BE As Pedidos_BE) As Boolean
+        Using l As New Datos.Lote()
+            If BE.IDEMPRESA = 0 Then BE.IDEMPRESA = Datos.IdEmpresa()
+            If BE.IDSUCURSAL = 0 Then BE.IDSUCURSAL = Datos.IdSucursal()
+            If BE.FECHA = Date.MinValue Then BE.FECHA = Now
+            If BE.NUMERO_SERIE = 0 Then BE.NUMERO_SERIE = 1
+            If String.IsNullOrEmpty(BE.CODIGO_ESTADO) Then BE.CODIGO_ESTADO = "01"
+            BE.NUMERO_PEDIDO = CInt(l.Escalar("SELECT COALESCE(MAX(numero_pedido), 0) + 1 FROM pedido WHERE idempresa = @e AND numero_serie = @s", "@e", BE.IDEMPRESA, "@s", BE.NUMERO_SERIE))
+            BE.IDAUDITORIA = l.Auditar(0, "CREACION")
+            BE.IDPEDIDO = l.Insertar("INSERT INTO pedido (fecha, idempresa, numero_serie, numero_pedido, codigo_documento, idpersona, codigo_moneda, codigo_forpag, idalmacen, " &
+                "idvendedor, codigo_comprador, idsucursal, idlista, porcentaje_impuesto, importe_neto, importe_descuento, importe_impuesto, importe_total, importe_inafecto, " &
+                "descuento_importe, importe_flete, porc_descuento, tipo_cambio, codigo_documento_generar, comentario, flag_aprobado, flag_precio_imponible, orden_cliente, idlocal, " &
+                "fecha_vencimiento, contacto_nombre, contacto_email, nom_contacto, email_contacto, dni_contacto, nro_telefono, direccion_entrega, ubigeo_torbetor, idagencia, " &
+                "idpedido_tipo, idtipo_transferencia, idecommerce, idorder, metodo_pago, payment_gateway, flag_cola, flag_canje_letras, idpersona_local, idusuario, codigo_estado, idauditoria) " &
+                "VALUES (@FECHA, @IDEMPRESA, @NUMERO_SERIE, @NUMERO_PEDIDO, @CODIGO_DOCUMENTO, @IDPERSONA, @CODIGO_MONEDA, @CODIGO_FORPAG, @IDALMACEN, @IDVENDEDOR, " &
+                "@CODIGO_COMPRADOR, @IDSUCURSAL, @IDLISTA, @PORCENTAJE_IMPUESTO, @IMPORTE_NETO, @IMPORTE_DESCUENTO, @IMPORTE_IMPUESTO, @IMPORTE_TOTAL, @IMPORTE_INAFECTO, " &
+                "@DESCUENTO_IMPORTE, @IMPORTE_FLETE, @PORC_DESCUENTO, @TIPO_CAMBIO, @CODIGO_DOCUMENTO_GENERAR, @COMENTARIO, COALESCE(@FLAG_APROBADO, 'N'), @FLAG_PRECIO_IMPONIBLE, " &
+                "@ORDEN_CLIENTE, @IDLOCAL, @FECHA_VENCIMIENTO, @CONTACTO_NOMBRE, @CONTACTO_EMAIL, @NOM_CONTACTO, @EMAIL_CONTACTO, @DNI_CONTACTO, @NRO_TELEFONO, @DIRECCION_ENTREGA, " &
+                "@UBIGEO_TORBETOR, @IDAGENCIA, @IDPEDIDO_TIPO, @IDTIPO_TRANSFERENCIA, @IDECOMMERCE, @IDORDER, @METODO_PAGO, @PAYMENT_GATEWAY, COALESCE(@FLAG_COLA, 'N'), " &
+                "COALESCE(@FLAG_CANJE_LETRAS, 'N'), @IDPERSONA_LOCAL, @usuario, @CODIGO_ESTADO, @IDAUDITORIA)", Datos.DeBE(BE, "@usuario", Datos.Usuario()))
+            Grabar(l, BE)
+            l.Confirmar()
+        End Using
+        Return BE.IDPEDIDO > 0
+    End Function
+
+    Public Function actualizar(ByVal BE As Pedidos_BE) As Boolean
+        Using l As New Datos.Lote()
+            BE.IDAUDITORIA = l.Auditar(BE.IDAUDITORIA, "MODIFICACION")
+            Dim n = l.Ejecutar("UPDATE pedido SET fecha = @FECHA, idpersona = @IDPERSONA, codigo_moneda = @CODIGO_MONEDA, codigo_forpag = @CODIGO_FORPAG, idalmacen = @IDALMACEN, " &
+                "idvendedor = @IDVENDEDOR, idlista = @IDLISTA, porcentaje_impuesto = @PORCENTAJE_IMPUESTO, importe_neto = @IMPORTE_NETO, importe_descuento = @IMPORTE_DESCUENTO, " &
+                "importe_impuesto = @IMPORTE_IMPUESTO, importe_total = @IMPORTE_TOTAL, importe_inafecto = @IMPORTE_INAFECTO, descuento_importe = @DESCUENTO_IMPORTE, " &
+                "importe_flete = @IMPORTE_FLETE, codigo_documento_generar = @CODIGO_DOCUMENTO_GENERAR, comentario = @COMENTARIO, orden_cliente = @ORDEN_CLIENTE, idlocal = @IDLOCAL, " &
+                "fecha_vencimiento = @FECHA_VENCIMIENTO, direccion_entrega = @DIRECCION_ENTREGA, idagencia = @IDAGENCIA, idpedido_tipo = @IDPEDIDO_TIPO, " &
+                "flag_canje_letras = COALESCE(@FLAG_CANJE_LETRAS, flag_canje_letras), idauditoria = @IDAUDITORIA WHERE idpedido = @IDPEDIDO", Datos.DeBE(BE))
+            l.Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @id", "@id", BE.IDPEDIDO)
+            l.Ejecutar("DELETE FROM pedido_movimiento WHERE idpedido = @id", "@id", BE.IDPEDIDO)
+            Grabar(l, BE)
+            l.Confirmar()
+            Return n > 0
+        End Using
+    End Function
+
+    Private Shared Sub Grabar(ByVal l As Datos.Lote, ByVal BE As Pedidos_BE)
+        Dim s = 0
+        If BE.Detalles IsNot Nothing Then
+            For Each d In BE.Detalles
+                s += 1
+                l.Ejecutar("INSERT INTO pedido_detalle (idpedido, secuencia, codigo_padre, codigo_producto, producto, sku_cliente, cantidad, cantidad_atendida, precio_unitario, " &
+                    "precio_bruto, precio_publico, porcentaje_descuento, descuento, porcentaje_impuesto, importe, importe_neto, importe_impuesto, importe_total, flag_inafecto, " &
+                    "flag_gasto_envio, obs, codigo_estado) VALUES (@id, @s, @CODIGO_PADRE, @CODIGO_PRODUCTO, @PRODUCTO, @SKU_CLIENTE, @CANTIDAD, @CANTIDAD_ATENDIDA, @PRECIO_UNITARIO, " &
+                    "@PRECIO_BRUTO, @PRECIO_PUBLICO, @PORCENTAJE_DESCUENTO, @DESCUENTO, @PORCENTAJE_IMPUESTO, @IMPORTE, @IMPORTE_NETO, @IMPORTE_IMPUESTO, @IMPORTE_TOTAL, " &
+                    "COALESCE(@FLAG_INAFECTO, 'N'), COALESCE(@flag_gasto_envio, 'N'), @obs, COALESCE(@CODIGO_ESTADO, '01'))", Datos.DeBE(d, "@id", BE.IDPEDIDO, "@s", s))
+            Next
+        End If
+        s = 0
+        If BE.MOVIMIENTOS IsNot Nothing Then
+            For Each m In BE.MOVIMIENTOS
+                s += 1
+                l.Ejecutar("INSERT INTO pedido_movimiento (idpedido, movimiento, fecha, codigo_forma_pagoventa, codigo_moneda, importe, importe_mn, importe_me, tipo_cambio, " &
+                    "codigo_banco, cuenta_banco, numero_cheque, banco_cheque, glosa) VALUES (@id, @s, COALESCE(@fecha, CURRENT_TIMESTAMP), @codigo_forma_pagoventa, @codigo_moneda, " &
+                    "@importe, @importe_mn, @importe_me, @tipo_cambio, @codigo_banco, @cuenta_banco, @numero_cheque, @banco_cheque, @glosa)", Datos.DeBE(m, "@id", BE.IDPEDIDO, "@s", s))
+            Next
+        End If
+    End Sub
+
+    Public Function traerPedidoPorId(ByVal Idpedido As Object) As Pedidos_BE
+        Dim BE = Datos.Obtener(Of Pedidos_BE)("SELECT a.* FROM pedido a WHERE a.idpedido = @id", "@id", CInt(Val(If(Idpedido, 0))))
+        If BE Is Nothing Then Return New Pedidos_BE
+        BE.persona = CStr(If(Datos.Escalar("SELECT persona FROM persona WHERE idpersona = @id", "@id", BE.IDPERSONA), ""))
+        Return BE
+    End Function
+
+    Public Function traerDetallePorId(ByVal Idpedido As Object) As DataTable
+        Return Datos.Tabla(Detalle & " WHERE a.idpedido = @id ORDER BY a.secuencia", "@id", CInt(Val(If(Idpedido, 0))))
+    End Function
+
+    Public Function traerMovimientosPorID(ByVal Idpedido As Object) As DataTable
+        Return Datos.Tabla("SELECT a.movimiento, a.fecha, a.codigo_forma_pagoventa, f.forma_pagoventa, a.codigo_moneda, a.importe, a.importe_mn, a.importe_me, a.tipo_cambio, " &
+                           "a.codigo_banco, a.cuenta_banco, a.numero_cheque, a.banco_cheque, a.glosa FROM pedido_movimiento a " &
+                           "LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = a.codigo_forma_pagoventa WHERE a.idpedido = @id ORDER BY a.movimiento", "@id", CInt(Val(If(Idpedido, 0))))
+    End Function
+
+    ''' <summary>Orders of the period; Filtro is given SQL over alias a (pedido) and p (persona).</summary>
+    Public Function traerPedidos(ByVal FechaInicio As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+        Return Datos.Tabla(Cabecera & Periodo(FechaInicio, FechaFin) & Datos.Filtro(Filtro) & " ORDER BY a.fecha DESC, a.idpedido DESC", "@ini", FechaInicio, "@fin", FechaFin)
+    End Function
+
+    Public Function TRAERPEDIDOS_Online(ByVal FechaInicio As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+        Return traerPedidos(FechaInicio, FechaFin, Filtro & " AND a.idecommerce <> 0")
+    End Function
+
+    Public Function traerPedidosEC(ByVal FechaInicio As Date, ByVal FechaFin As Date, ByVal Filtro As String) As DataTable
+        Return Datos.Tabla("SELECT a.idpedido, a.idorder AS ""NUM. PEDIDO WEB"", a.fecha AS ""FECHA"", p.persona AS ""CLIENTE"", p.numero_identidad AS ""NUM. DOC"", " &
+            "COALESCE(d.abreviado, 'PED') || '-' || CAST(a.numero_pedido AS varchar(10)) AS ""DOCUMENTO"", al.almacen AS ""ALMACEN"", a.direccion_entrega AS ""DIRECCION_ENTREGA"", " &
+            "p.departamento AS ""DEPARTAMENTO"", p.ubigeo_ciudad AS ""PROVINCIA"", p.distrito AS ""DISTRITO"", a.ubigeo_torbetor AS ""UBIGEO_TORBETOR"", a.importe_total AS ""IMPORTE TOTAL"", " &
+            "a.flag_cola AS ""ENVIADO TORBETOR"", a.fecha_envio_aprobacion AS ""FECHA ENVIO TORBETOR"", a.codigo_estado AS ""CODIGO_ESTADO_ENVIO"", a.codigo_estado, a.idauditoria, " &
+            "a.idorder AS IDORDER, a.idecommerce AS IDECOMMERCE, a.numero_pedido, a.flag_aprobado, a.idusuario FROM pedido a LEFT JOIN persona p ON p.idpersona = a.idpersona " &
+            "LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento " &
+            "WHERE a.idecommerce <> 0 AND CAST(a.fecha AS date) BETWEEN @ini AND @fin" & Datos.Filtro(Filtro) & " ORDER BY a.fecha DESC", "@ini", FechaInicio.Date, "@fin", FechaFin.Date)
+    End Function
+
+    Public Function traerPedidosEcommerce(ByVal Filtro As String) As DataTable
+        Return Datos.Tabla(Cabecera & " AND a.idecommerce <> 0" & Datos.Filtro(Filtro) & " ORDER BY a.fecha DESC")
+    End Function
+
+    Public Function PedidosECEnviadosTorbetor() As DataTable
+        Return Datos.Tabla(Cabecera & " AND a.idecommerce <> 0 AND a.flag_cola = 'S' ORDER BY a.fecha DESC")
+    End Function
+
+    Public Function listarTodosTipo() As DataTable
+        Return Datos.Tabla("SELECT idpedido_tipo, descripcion FROM pedido_tipo WHERE codigo_estado = '01' ORDER BY idpedido_tipo")
+    End Function
+
+    Public Function listarTodosVendedoresMayorista() As DataTable
+        Return Datos.Tabla("SELECT codigo_vendedor AS idvendedor, codigo_vendedor, vendedor, abreviado FROM vendedor WHERE codigo_estado = '01' AND flag_mayorista = 'S' ORDER BY vendedor")
+    End Function
+
+    ''' <summary>The customer's delivery points (persona_local).</summary>
+    Public Function TraerLocales(ByVal Idpersona As Object) As DataTable
+        Return Datos.Tabla("SELECT secuencia AS idlocal, agencia AS local, direccion, departamento, provincia, distrito, ubigeo, numero_identidad FROM persona_local " &
+                           "WHERE idpersona = @id ORDER BY secuencia", "@id", CInt(Val(If(Idpersona, 0))))
+    End Function
+
+    Public Function Pedidos_Agencia() As DataTable
+        Return Datos.Tabla("SELECT l.idagencia, l.agencia, l.direccion, p.numero_identidad, a.comentario AS glosa, p.persona AS identificado, a.idpedido FROM pedido a " &
+                           "JOIN persona p ON p.idpersona = a.idpersona JOIN persona_local l ON l.idpersona = a.idpersona AND l.secuencia = a.idlocal " &
+                           "WHERE a.codigo_estado NOT IN ('05') AND a.idagencia <> 0 ORDER BY a.fecha DESC")
+    End Function
+
+    ''' <summary>The documents generated from the order (FLAG_ENVIADO, CODIGO_ESTADO): an approved order may be undone
+    ''' only while they are unsent or complete.</summary>
+    Public Function ValidacionPedidos(ByVal Idpedido As Object) As DataTable
+        Return Datos.Tabla("SELECT idtransaccion, documento, flag_enviado AS FLAG_ENVIADO, codigo_estado AS CODIGO_ESTADO FROM cabecera_documento WHERE idpedido = @id",
+                           "@id", CInt(Val(If(Idpedido, 0))))
+    End Function
+
+    Public Sub envioAprobacion(ByVal Idpedido As Object, ByVal Codigo_Usuario As String)
+        Dim id = CInt(Val(If(Idpedido, 0)))
+        Dim aud = Datos.Auditar(CInt(Val(If(Datos.Escalar("SELECT idauditoria FROM pedido WHERE idpedido = @id", "@id", id), 0))), "ENVIO A APROBACION", Codigo_Usuario)
+        Datos.Ejecutar("UPDATE pedido SET codigo_estado = '29', usuario_aprobador = @u, fecha_envio_aprobacion = CURRENT_TIMESTAMP, idauditoria = @aud " &
+                       "WHERE idpedido = @id AND codigo_estado <> '05'", "@u", Codigo_Usuario, "@aud", aud, "@id", id)
+    End Sub
+
+    ''' <summary>The same for an online order, found by its store and order number.</summary>
+    Public Sub envioAprobacion2(ByVal Idorder As Object, ByVal Idecommerce As Object, ByVal Codigo_Usuario As String)
+        For Each r As DataRow In PorOrden(Idorder, Idecommerce).Rows
+            envioAprobacion(r("idpedido"), Codigo_Usuario)
+        Next
+    End Sub
+
+    Public Function pedidosPorAprobarPorUsuario(ByVal Codigo_Usuario As String) As DataTable
+        Return Datos.Tabla(Cabecera & " AND a.codigo_estado = '29' AND a.usuario_aprobador = @u ORDER BY a.fecha", "@u", Codigo_Usuario)
+    End Function
+
+    Public Function aprobarPedido(ByVal Idpedido As Object, ByVal IdAuditoria As Object) As Boolean
+        Dim aud = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "APROBACION")
+        Return Datos.Ejecutar("UPDATE pedido SET codigo_estado = '25', flag_aprobado = 'S', fecha_aprobacion = CURRENT_TIMESTAMP, idauditoria = @aud " &
+                              "WHERE idpedido = @id AND codigo_estado = '29'", "@aud", aud, "@id", CInt(Val(If(Idpedido, 0)))) > 0
+    End Function
+
+    Public Sub desaprobarPedido(ByVal Idpedido As Object, ByVal IdAuditoria As Object, ByVal Motivo As String)
+        Dim aud = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "DESAPROBACION", Motivo)
+        Datos.Ejecutar("UPDATE pedido SET codigo_estado = '01', flag_aprobado = 'N', obs_rechazado = @m, idauditoria = @aud WHERE idpedido = @id",
+                       "@m", Motivo, "@aud", aud, "@id", CInt(Val(If(Idpedido, 0))))
+    End Sub
+
+    Public Sub desaprobarPedido2(ByVal Idorder As Object, ByVal Idecommerce As Object, ByVal Idpedido As Object, ByVal IdAuditoria As Object, ByVal Motivo As String)
+        For Each r As DataRow In PorOrden(Idorder, Idecommerce).Rows
+            desaprobarPedido(r("idpedido"), r("idauditoria"), Motivo)
+        Next
+    End Sub
+
+    Public Sub Anula(ByVal Idpedido As Object, ByVal IdAuditoria As Object)
+        Dim aud = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULACION")
+        Datos.Ejecutar("UPDATE pedido SET codigo_estado = '05', idauditoria = @aud WHERE idpedido = @id", "@aud", aud, "@id", CInt(Val(If(Idpedido, 0))))
+    End Sub
+
+    Public Sub Anula2(ByVal Idorder As Object, ByVal Idecommerce As Object, ByVal Idpedido As Object, ByVal IdAuditoria As Object)
+        For Each r As DataRow In PorOrden(Idorder, Idecommerce).Rows
+            Anula(r("idpedido"), r("idauditoria"))
+        Next
+    End Sub
+
+    ''' <summary>Puts the orders of the online order number in the state given; Adicional is given SQL for SET (e.g. flag_aprobado='N').</summary>
+    Public Function cambiaEstado(ByVal Idorder As Object, ByVal IdAuditoria As Object, ByVal Codigo_Estado As String, ByVal Glosa As String, ByVal Adicional As String) As Boolean
+        Dim aud = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), Glosa)
+        Return Datos.Ejecutar("UPDATE pedido SET codigo_estado = @e, idauditoria = @aud" & If(String.IsNullOrEmpty(Adicional), "", ", " & Adicional) &
+                              " WHERE idorder = @o", "@e", Codigo_Estado, "@aud", aud, "@o", CInt(Val(If(Idorder, 0)))) > 0
+    End Function
+
+    Private Shared Function PorOrden(ByVal Idorder As Object, ByVal Idecommerce As Object) As DataTable
+        Return Datos.Tabla("SELECT idpedido, idauditoria FROM pedido WHERE idorder = @o AND idecommerce = @e", "@o", CInt(Val(If(Idorder, 0))), "@e", CInt(Val(If(Idecommerce, 0))))
+    End Function
+
+    Public Function analisisPedido(ByVal FechaInicio As Object, ByVal FechaFin As Object, ByVal Idpersona As Object, ByVal Idzona As Object, ByVal Idpedido_Tipo As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idpedido AS IDPEDIDO, a.numero_pedido AS NUMERO_PEDIDO, a.fecha AS FECHA_PEDIDO, p.persona AS PERSONA, p.departamento AS DEPARTAMENTO, " &
+            "p.ubigeo_ciudad AS PROVINCIA, p.distrito AS DISTRITO, v.vendedor AS VENDEDOR, z.zona, t.descripcion AS tipo, e.estado AS ESTADO, f.forma_pago AS FORMA_PAGO, c.canal AS CANAL, " &
+            "b.codigo_producto AS CODIGO_PRODUCTO, pr.producto AS PRODUCTO, mk.marca AS MARCA, b.cantidad AS CANTIDAD, b.importe_total AS IMPORTE, b.importe_neto AS IMPORTE_SUBTOTAL, " &
+            "(SELECT MAX(cd.documento) FROM cabecera_documento cd WHERE cd.idpedido = a.idpedido) AS NRO_FACTURA, " &
+            "(SELECT COUNT(*) FROM cabecera_documento cd WHERE cd.idpedido = a.idpedido) AS CANTIDAD_NRO_FACTURA, 1 AS TPEDIDO " &
+            "FROM pedido a JOIN pedido_detalle b ON b.idpedido = a.idpedido LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN vendedor v ON v.codigo_vendedor = a.idvendedor " &
+            "LEFT JOIN zona_comercial z ON z.idzona = v.idzona LEFT JOIN pedido_tipo t ON t.idpedido_tipo = a.idpedido_tipo LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
+            "LEFT JOIN forma_pago f ON f.codigo_forpag = a.codigo_forpag LEFT JOIN persona_canal pc ON pc.idpersona = a.idpersona LEFT JOIN canal c ON c.idcanal = pc.idcanal " &
+            "LEFT JOIN producto pr ON pr.codigo_producto = b.codigo_producto LEFT JOIN marca mk ON mk.codigo_marca = pr.codigo_marca " &
+            "WHERE CAST(a.fecha AS date) BETWEEN @ini AND @fin AND a.codigo_estado <> '05' AND (@per = 0 OR a.idpersona = @per) AND (@z = 0 OR v.idzona = @z) " &
+            "AND (@t = 0 OR a.idpedido_tipo = @t) ORDER BY a.fecha", "@ini", FechaInicio, "@fin", FechaFin, "@per", CInt(Val(If(Idpersona, 0))),
+            "@z", CInt(Val(If(Idzona, 0))), "@t", CInt(Val(If(Idpedido_Tipo, 0))))
+    End Function
+
+    ''' <summary>Transfers to consignment customers requested by orders (idtipo_transferencia &lt;&gt; 0); Filtro is given SQL over a.</summary>
+    Public Function tranferenciaPedidos(ByVal FechaInicio As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+        Return Datos.Tabla("SELECT a.idpedido, a.fecha AS fecha_emision, a.fecha_vencimiento, a.comentario AS glosa, al.almacen AS almacen_origen, p.persona AS almacen_destino, " &
+            "e.estado, a.codigo_estado, a.idpedido_tipo AS IDPEDIDO_TIPO, t.descripcion AS tipo, a.flag_cola AS CODIGO_ESTADO_COLA, " &
+            "CASE WHEN a.flag_cola = 'S' THEN 'ENVIADO' ELSE 'PENDIENTE' END AS ESTADO_COLA, a.idauditoria FROM pedido a LEFT JOIN almacen al ON al.idalmacen = a.idalmacen " &
+            "LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado LEFT JOIN pedido_tipo t ON t.idpedido_tipo = a.idpedido_tipo " &
+            "WHERE a.idtipo_transferencia <> 0" & Periodo(FechaInicio, FechaFin) & Datos.Filtro(Filtro) & " ORDER BY a.fecha DESC", "@ini", FechaInicio, "@fin", FechaFin)
+    End Function
+
+    Public Function tranferenciaPedidosComercial(ByVal FechaInicio As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+        Return tranferenciaPedidos(FechaInicio, FechaFin, Filtro)
+    End Function
+
+    Public Function tranferenciaPedidosId(ByVal Idpedido As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idpedido, a.secuencia, a.codigo_producto, a.codigo_producto AS codigo_producto_conversion, pr.producto, pr.codigo_unimed AS unidad_medida, " &
+            "a.cantidad, a.cantidad AS cantidad_solicitada, a.cantidad_atendida AS CANTIDAD_ATENDIDA FROM pedido_detalle a LEFT JOIN producto pr ON pr.codigo_producto = a.codigo_producto " &
+            "WHERE a.idpedido = @id ORDER BY a.secuencia", "@id", CInt(Val(If(Idpedido, 0))))
+    End Function
+
+    Public Function tranferenciaPedidosIdComercial(ByVal Idpedido As Object) As DataTable
+        Return tranferenciaPedidosId(Idpedido)
+    End Function
+
+    ''' <summary>Wholesale receivables by customer and age of the balance; Filtro is given SQL over a (cabecera_documento).</summary>
+    Public Function VerReporteMayorista(ByVal FechaInicio As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+        Return Datos.Tabla(Documento_Transaccion_BL.Cartera & Periodo(FechaInicio, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a WHERE a.saldo <> 0 ORDER BY a.persona, a.fecha_emision",
+                           "@ini", FechaInicio, "@fin", FechaFin)
+    End Function
+
+    ''' <summary>The same report for the orders of the period (what is ordered, delivered and owed).</summary>
+    Public Function VerReporteMayoristaPed(ByVal FechaInicio As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+        Return Datos.Tabla(Documento_Transaccion_BL.Cartera & " AND a.idpedido <> 0" & Periodo(FechaInicio, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.persona, a.fecha_emision",
+                           "@ini", FechaInicio, "@fin", FechaFin)
+    End Function
+
+    ''' <summary>" AND date BETWEEN @ini AND @fin" when both dates are given.</summary>
+    Friend Shared Function Periodo(ByVal Ini As Object, ByVal Fin As Object, Optional ByVal Campo As String = "a.fecha") As String
+        If Ini Is Nothing OrElse IsDBNull(Ini) OrElse Fin Is Nothing OrElse IsDBNull(Fin) Then Return ""
+        If Not IsDate(Ini) OrElse CDate(Ini).Year < 1753 Then Return ""
+        Return " AND CAST(" & Campo & " AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date)"
+    End Function
+
+End Class

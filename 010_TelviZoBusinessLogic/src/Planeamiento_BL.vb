@@ -1,0 +1,124 @@
+''' <summary>Purchase planning (plan): a brand's plan for a season in phases (plan_fase), its buy lines ("BA", plan_ba),
+''' their summary, budget and follow-up against the purchase orders.</summary>
+Public Class Planeamiento_BL
+
+    Private Const Lineas As String = "SELECT a.*, a.descripcion AS descripcion_ba, a.fase AS idfase, c.canal, m.marca, p.persona AS ""Cliente"", e.estado, 'N' AS ok, " &
+        "a.costo_unit_local_plan * a.unidades AS costoplanificado, a.costo_unit_local_neg * a.unidades AS costonegociado FROM plan_ba a LEFT JOIN canal c ON c.idcanal = a.idcanal " &
+        "LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN persona p ON p.idpersona = a.idcliente LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE a.codigo_estado <> '05'"
+
+    ''' <summary>Plans of the brand (by its name; "" for all) that overlap the period, with their phases.</summary>
+    Public Function TraerPlan(ByVal Marca As String, ByVal FechaIni As Date, ByVal FechaFin As Date) As DataTable
+        Return Datos.Tabla("SELECT a.idplan, a.titulo, a.tipo_plan, a.codigo_marca, m.marca, a.idtemporada, a.codigo_solicitante, a.fecha_inicio, a.fecha_fin, a.codigo_estado, e.estado, " &
+            "f.fase, f.codigo_estado AS estado_fase FROM plan a LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
+            "LEFT JOIN plan_fase f ON f.idplan = a.idplan WHERE (@m = '' OR m.marca = @m) AND a.fecha_inicio <= @fin AND a.fecha_fin >= @ini ORDER BY a.idplan, f.fase",
+            "@m", If(Marca, ""), "@ini", FechaIni, "@fin", FechaFin)
+    End Function
+
+    ''' <summary>Puts the phase of the plan in the state given (07 closes it); the phase is created when it did not exist.</summary>
+    Public Sub CambiarEstadoFase(ByVal Codigo_Estado As String, ByVal IdPlan As String, ByVal Fase As String, ByVal Usuario As Object)
+        Dim n = Datos.Ejecutar("UPDATE plan_fase SET codigo_estado = @e, fecha = CURRENT_TIMESTAMP, usuario = @u WHERE idplan = @p AND fase = @f",
+                               "@e", Codigo_Estado, "@u", If(Usuario, Datos.Usuario()), "@p", CInt(Val(IdPlan)), "@f", CInt(Val(Fase)))
+        If n = 0 Then Datos.Ejecutar("INSERT INTO plan_fase (idplan, fase, codigo_estado, fecha, usuario) VALUES (@p, @f, @e, CURRENT_TIMESTAMP, @u)",
+                                     "@e", Codigo_Estado, "@u", If(Usuario, Datos.Usuario()), "@p", CInt(Val(IdPlan)), "@f", CInt(Val(Fase)))
+    End Sub
+
+    ''' <summary>The buy lines of the plan's phase (IdPadre 0: all).</summary>
+    Public Function TraerPlanBA(ByVal IdPlan As Object, ByVal NroFase As Object, ByVal IdPadre As Object) As DataTable
+        Return Datos.Tabla(Lineas & " AND a.idplan = @p AND a.fase = @f AND (@pa = 0 OR a.idpadre = @pa) ORDER BY a.idplan_ba",
+                           "@p", CInt(Val(If(IdPlan, 0))), "@f", CInt(Val(If(NroFase, 0))), "@pa", CInt(Val(If(IdPadre, 0))))
+    End Function
+
+    Public Function TraerPlanBAcbo(ByVal Filtro As String) As DataTable
+        Return Datos.Tabla("SELECT a.idplan, a.titulo, a.fecha_inicio, a.fecha_fin FROM plan a WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " ORDER BY a.idplan DESC")
+    End Function
+
+    ''' <summary>Per phase: lines, parent styles, units and budget of the plan.</summary>
+    Public Function TraerPlanBAResumen(ByVal IdPlan As Object, ByVal IdFase As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idplan, a.fase, a.fase AS idfase, COUNT(*) AS nro_modelos, COUNT(DISTINCT a.codigo_padre) AS nro_padres, SUM(a.unidades) AS unidades, " &
+            "SUM(a.costo_unit_local_plan * a.unidades) AS costoplanificado, SUM(a.vta_retail) AS vta_retail FROM plan_ba a WHERE a.codigo_estado <> '05' AND a.idplan = @p " &
+            "AND (@f = 0 OR a.fase = @f) GROUP BY a.idplan, a.fase ORDER BY a.fase", "@p", CInt(Val(If(IdPlan, 0))), "@f", CInt(Val(If(IdFase, 0))))
+    End Function
+
+    Public Function TraerNroPadresFase(ByVal Filtro As String) As DataTable
+        Return Datos.Tabla("SELECT a.fase, COUNT(DISTINCT a.codigo_padre) AS nro_padres, COUNT(*) AS nro_modelos FROM plan_ba a WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) &
+                           " GROUP BY a.fase ORDER BY a.fase")
+    End Function
+
+    Public Function TraerSeguimientoBA(ByVal Filtro As String) As DataTable
+        Return Datos.Tabla("SELECT a.idplan_ba, a.codigo_padre, a.nombre_estilo, a.unidades AS cantsolicitada, COALESCE((SELECT SUM(d.cantidad) FROM detalle_kardex d JOIN kardex k " &
+            "ON k.idkardex = d.idkardex JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE p.codigo_padre = a.codigo_padre AND k.tipo_movimiento = 'I' AND k.codigo_estado <> '05'), 0) " &
+            "AS cantatendida FROM plan_ba a WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " ORDER BY a.idplan_ba")
+    End Function
+
+    Public Function TraerpresupuestoBA(ByVal Filtro As String) As DataTable
+        Return Datos.Tabla("SELECT a.idcanal, c.canal, SUM(a.costo_unit_local_plan * a.unidades) AS costospresupuesto, SUM(a.vta_retail) AS vta_retail, SUM(a.contribucion) AS contribucion " &
+            "FROM plan_ba a LEFT JOIN canal c ON c.idcanal = a.idcanal WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " GROUP BY a.idcanal, c.canal ORDER BY c.canal")
+    End Function
+
+    Public Function TraerResumenBA(ByVal Filtro As String) As DataTable
+        Return Datos.Tabla("SELECT a.fase, SUM(a.unidades) AS unidades, SUM(a.costo_unit_local_plan * a.unidades) AS costoplanificado, SUM(a.costo_unit_local_neg * a.unidades) AS costonegociado, " &
+            "SUM(a.vta_retail) AS vta_retail FROM plan_ba a WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " GROUP BY a.fase ORDER BY a.fase")
+    End Function
+
+    ''' <summary>Adds every line of the table to the plan (the columns that plan_ba has).</summary>
+    Public Function CrearBA(ByVal TBDetalle As DataTable, ByVal IdPlan As Object, ByVal Fase As Object) As Boolean
+        Using l As New Datos.Lote()
+            For Each r As DataRow In TBDetalle.Rows
+                If r.RowState = DataRowState.Deleted Then Continue For
+                Insertar(l, r, CInt(Val(If(IdPlan, 0))))
+            Next
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
+    ''' <summary>Saves the edited lines: new ones are added, changed ones updated, those in IdEliminadas (a list of ids) dropped.</summary>
+    Public Function ActualizarPlanBA(ByVal TBDetalle As DataTable, ByVal TipoEdicion As Object, ByVal IdEliminadas As String) As Boolean
+        Using l As New Datos.Lote()
+            For Each id In If(IdEliminadas, "").Split(","c)
+                If Val(id) > 0 Then l.Ejecutar("UPDATE plan_ba SET codigo_estado = '05' WHERE idplan_ba = @id", "@id", CInt(Val(id)))
+            Next
+            Dim nombres = Columnas(l, TBDetalle)
+            For Each r As DataRow In TBDetalle.Rows
+                If r.RowState = DataRowState.Deleted OrElse r.RowState = DataRowState.Unchanged Then Continue For
+                If r.RowState = DataRowState.Added OrElse Val(r("idplan_ba").ToString()) = 0 Then
+                    Insertar(l, r, CInt(Val(r("idplan").ToString())))
+                    Continue For
+                End If
+                Dim p As New System.Collections.Generic.List(Of Object)({"@idplan_ba", r("idplan_ba")})
+                Dim sets As New System.Collections.Generic.List(Of String)
+                For Each c In nombres
+                    If c = "idplan_ba" OrElse c = "idplan" Then Continue For
+                    sets.Add(c & " = @" & c) : p.Add("@" & c) : p.Add(If(IsDBNull(r(c)), Nothing, r(c)))
+                Next
+                If sets.Count > 0 Then l.Ejecutar("UPDATE plan_ba SET " & String.Join(", ", sets) & " WHERE idplan_ba = @idplan_ba", p.ToArray())
+            Next
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
+    Public Sub Eliminar(ByVal IdPlan As String, ByVal IdPlan_BA As String)
+        Datos.Ejecutar("UPDATE plan_ba SET codigo_estado = '05' WHERE idplan = @p AND idplan_ba = @b", "@p", CInt(Val(IdPlan)), "@b", CInt(Val(IdPlan_BA)))
+    End Sub
+
+    ''' <summary>The columns of the table that plan_ba also has (names from plan_ba itself, so only known names reach the SQL).</summary>
+    Private Shared Function Columnas(ByVal l As Datos.Lote, ByVal TB As DataTable) As System.Collections.Generic.List(Of String)
+        Dim lista As New System.Collections.Generic.List(Of String)
+        For Each c As DataColumn In l.Tabla("SELECT * FROM plan_ba WHERE 1 = 0").Columns
+            If TB.Columns.Contains(c.ColumnName) Then lista.Add(c.ColumnName.ToLower())
+        Next
+        Return lista
+    End Function
+
+    Private Shared Sub Insertar(ByVal l As Datos.Lote, ByVal r As DataRow, ByVal IdPlan As Integer)
+        Dim nombres As New System.Collections.Generic.List(Of String)({"idplan"})
+        Dim p As New System.Collections.Generic.List(Of Object)({"@idplan", IdPlan})
+        For Each c In Columnas(l, r.Table)
+            If c = "idplan_ba" OrElse c = "idplan" Then Continue For
+            nombres.Add(c) : p.Add("@" & c) : p.Add(If(IsDBNull(r(c)), Nothing, r(c)))
+        Next
+        l.Ejecutar("INSERT INTO plan_ba (" & String.Join(", ", nombres) & ") VALUES (@" & String.Join(", @", nombres) & ")", p.ToArray())
+    End Sub
+
+End Class

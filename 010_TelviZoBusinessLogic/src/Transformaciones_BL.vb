@@ -1,0 +1,82 @@
+''' <summary>Transformations (transformacion and its lines): products that leave the warehouse (S) to become other products that enter it (E),
+''' with the services of purchase orders charged to them (flag_servicio). The exit and entry documents are kardex documents linked by confirmaMovimiento.</summary>
+Public Class Transformaciones_BL
+
+    Private Shared Function Lineas(Id As Object, EntradaSalida As String, Servicio As String) As DataTable
+        Return Datos.Tabla("SELECT d.secuencia, d.codigo_producto, p.producto, p.codigo_unimed, d.cantidad, d.costo_unitario AS costo, d.cantidad * d.costo_unitario AS importe_total, " &
+            "d.precio_unitario, d.idorden, o.numero_orden, o.codigo_moneda AS simbolo_moneda FROM transformacion_detalle d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
+            "LEFT JOIN compras_orden_cabecera o ON o.idorden = d.idorden WHERE d.idtransformacion = @id AND d.entrada_salida = @es AND d.flag_servicio = @s ORDER BY d.secuencia",
+            "@id", Kardex_BL.Id(Id), "@es", EntradaSalida, "@s", Servicio)
+    End Function
+
+    Public Function TraerEntradas(ByVal IdTransformacion As Object, ByVal IdAlmacen As Object) As DataTable
+        Return Lineas(IdTransformacion, "E", "N")
+    End Function
+
+    Public Function TraerSalidas(ByVal IdTransformacion As Object, ByVal IdAlmacen As Object) As DataTable
+        Return Lineas(IdTransformacion, "S", "N")
+    End Function
+
+    ''' <summary>The services charged to the transformation; for a new one (0), the service lines (flag_inventario N) of approved purchase orders not yet charged.</summary>
+    Public Function TraerServicios(ByVal IdTransformacion As Object) As DataTable
+        If Kardex_BL.Id(IdTransformacion) > 0 Then Return Lineas(IdTransformacion, "E", "S")
+        Return Datos.Tabla("SELECT d.secuencia, d.codigo_producto, d.descripcion_articulo AS producto, d.codigo_unimed, d.cantidad, d.precio_unitario AS costo, d.importe_total, " &
+            "d.precio_unitario, o.idorden, o.numero_orden, o.codigo_moneda AS simbolo_moneda FROM compras_orden_detalle d JOIN compras_orden_cabecera o ON o.idorden = d.idorden " &
+            "WHERE d.flag_inventario = 'N' AND o.codigo_estado = '25' AND NOT EXISTS (SELECT 1 FROM transformacion_detalle t JOIN transformacion x ON x.idtransformacion = t.idtransformacion " &
+            "WHERE t.idorden = d.idorden AND t.codigo_producto = d.codigo_producto AND x.codigo_estado <> '05') ORDER BY o.numero_orden, d.secuencia")
+    End Function
+
+    Public Function traerTransformacionPoriD(ByVal IdTransformacion As Object) As TransformacionesBE
+        Dim BE = Datos.Obtener(Of TransformacionesBE)("SELECT idtransformacion, idalmacen, fecha_emision, tipo_cambio, obs, flag_aprobacion, codigo_estado, idauditoria FROM transformacion " &
+                                                     "WHERE idtransformacion = @id", "@id", Kardex_BL.Id(IdTransformacion))
+        If BE IsNot Nothing Then BE.Detalles = Datos.Lista(Of TransformacionesBE.DetalleBE)("SELECT secuencia, codigo_producto, entrada_salida, flag_servicio, cantidad, costo_unitario, " &
+            "precio_unitario, porc_descuento, importe_total, idorden FROM transformacion_detalle WHERE idtransformacion = @id ORDER BY secuencia", "@id", BE.Idtransformacion)
+        Return BE
+    End Function
+
+    ''' <summary>Saves a new transformation (in process, state 06); returns its id.</summary>
+    Public Function nuevo(ByVal BE As TransformacionesBE) As Integer
+        Using l As New Datos.Lote()
+            BE.Idauditoria = l.Auditar(0, "CREACION")
+            BE.Idtransformacion = l.Insertar("INSERT INTO transformacion (idalmacen, fecha_emision, tipo_cambio, obs, flag_aprobacion, codigo_estado, idauditoria) VALUES (@Idalmacen, " &
+                "@Fecha_emision, @Tipo_cambio, @Obs, COALESCE(@Flag_aprobacion, 'N'), COALESCE(@Codigo_estado, '06'), @Idauditoria)", Datos.DeBE(BE))
+            Grabar(l, BE)
+            l.Confirmar()
+        End Using
+        Return BE.Idtransformacion
+    End Function
+
+    Public Function actualizar(ByVal BE As TransformacionesBE) As Boolean
+        Using l As New Datos.Lote()
+            BE.Idauditoria = l.Auditar(BE.Idauditoria, "MODIFICACION")
+            Dim n = l.Ejecutar("UPDATE transformacion SET idalmacen = @Idalmacen, fecha_emision = @Fecha_emision, tipo_cambio = @Tipo_cambio, obs = @Obs, idauditoria = @Idauditoria " &
+                               "WHERE idtransformacion = @Idtransformacion", Datos.DeBE(BE))
+            l.Ejecutar("DELETE FROM transformacion_detalle WHERE idtransformacion = @id", "@id", BE.Idtransformacion)
+            Grabar(l, BE)
+            l.Confirmar()
+            Return n > 0
+        End Using
+    End Function
+
+    Private Shared Sub Grabar(l As Datos.Lote, BE As TransformacionesBE)
+        For Each d In If(BE.Detalles, New List(Of TransformacionesBE.DetalleBE))
+            l.Ejecutar("INSERT INTO transformacion_detalle (idtransformacion, secuencia, codigo_producto, entrada_salida, flag_servicio, cantidad, costo_unitario, precio_unitario, " &
+                "porc_descuento, importe_total, idorden) VALUES (@id, @Secuencia, @Codigo_producto, @Entrada_salida, COALESCE(@Flag_servicio, 'N'), @Cantidad, @Costo_unitario, " &
+                "@Precio_unitario, @Porc_descuento, @Importe_total, NULLIF(@Idorden, 0))", Datos.DeBE(d, "@id", BE.Idtransformacion))
+        Next
+    End Sub
+
+    ''' <summary>Links the transformation's exit (S) or entry (E) warehouse document.</summary>
+    Public Function confirmaMovimiento(ByVal IdTransformacion As Object, ByVal IdKardex As Object, ByVal EntradaSalida As Object) As Boolean
+        Dim col = If(CStr(If(EntradaSalida, "")) = "E", "idkardex_entrada", "idkardex_salida")
+        Datos.Ejecutar("UPDATE kardex SET idtransformacion = @t WHERE idkardex = @k", "@t", Kardex_BL.Id(IdTransformacion), "@k", Kardex_BL.Id(IdKardex))
+        Return Datos.Ejecutar("UPDATE transformacion SET " & col & " = @k WHERE idtransformacion = @t", "@t", Kardex_BL.Id(IdTransformacion), "@k", Kardex_BL.Id(IdKardex)) > 0
+    End Function
+
+    ''' <summary>Approves the transformation (state 25).</summary>
+    Public Function aprobar(ByVal IdTransformacion As Object, ByVal IdAuditoria As Object) As Boolean
+        Return Datos.Ejecutar("UPDATE transformacion SET flag_aprobacion = 'S', codigo_estado = '25', idauditoria = @aud WHERE idtransformacion = @t",
+                              "@t", Kardex_BL.Id(IdTransformacion), "@aud", Datos.Auditar(Kardex_BL.Id(IdAuditoria), "APROBACION")) > 0
+    End Function
+
+End Class

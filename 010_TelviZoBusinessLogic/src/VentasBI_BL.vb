@@ -1,0 +1,99 @@
+''' <summary>Sales analyses (pivot screens DM*): every line sold, with its product's brand (g), category (f), line (h), season (x) and
+''' branch (d, j) at hand, so that the screens' given filter texts apply; credit notes count negative (factor -1).</summary>
+Public Class VentasBI_BL
+
+    Friend Const Lineas As String = "SELECT a.*, g.marca, f.categoria, h.linea, x.item AS temporada, d.sucursal, d.sucursal AS punto_emision, d.idcanal, " &
+        "CAST(d.idcanal AS varchar(10)) AS canal, e.empresa FROM (SELECT c.idtransaccion, c.idempresa, c.idsucursal, c.fecha_documento, CAST(c.fecha_documento AS date) AS fecha_documento2, " &
+        "EXTRACT(YEAR FROM c.fecha_documento) AS anio, EXTRACT(MONTH FROM c.fecha_documento) AS mes, c.codigo_documento, c.numero_serie, c.numero_documento, c.documento, " &
+        "c.flag_notacredito, c.idpersona, COALESCE(pe.persona, c.nombre) AS persona, pe.numero_identidad, pe.email1, pe.telefono, pe.direccion, pe.distrito, c.idvendedor, " &
+        "l.secuencia, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, p.codigo_padre, p.codigo_marca, p.codigo_categoria AS idcategoria, p.codigo_linea AS idlinea, " &
+        "p.sublinea, p.coleccion, p.color, p.talla, p.origen, p.codigo_unimed AS unidad_medida, p.codigotemporada, p.codigo_barras, " &
+        "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS factor, l.cantidad * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS cantidad, l.precio_unitario, " &
+        "l.porcentaje_descuento AS porc_descuento, l.importe_descuento, (l.importe_subtotal) * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_subtotal, " &
+        "l.importe_impuesto * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_impuesto, l.importe_total * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_total, " &
+        "l.costo_unitario, l.cantidad * l.costo_unitario * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS costo_venta FROM detalle_documento l " &
+        "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
+        "LEFT JOIN persona pe ON pe.idpersona = c.idpersona WHERE c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h) a " &
+        "LEFT JOIN marca g ON g.codigo_marca = a.codigo_marca LEFT JOIN familia_categoria f ON f.idcategoria = a.idcategoria " &
+        "LEFT JOIN familia_linea h ON h.idcategoria = a.idcategoria AND h.idlinea = a.idlinea LEFT JOIN (SELECT codigotemporada AS iditem, temporada AS item FROM temporada) x " &
+        "ON x.iditem = a.codigotemporada LEFT JOIN m_sucursales d ON d.idsucursal = a.idsucursal LEFT JOIN m_sucursales j ON j.idsucursal = a.idsucursal " &
+        "LEFT JOIN empresa e ON e.idempresa = a.idempresa WHERE 1 = 1"
+
+    ''' <summary>The lines between the dates: Filtro is given SQL over the aliases a, g, f, h, x, d, j; IdPersona (not 0) one customer;
+    ''' Filtro2 given SQL over the row (T1: departamento, provincia, distrito, zona, TXD ...).</summary>
+    Friend Shared Function Ventas(Desde As Object, Hasta As Object, Filtro As Object, IdPersona As Integer, Filtro2 As Object) As DataTable
+        Return Datos.Tabla("SELECT * FROM (SELECT v.*, CAST(NULL AS varchar(100)) AS departamento, CAST(NULL AS varchar(100)) AS provincia, CAST(NULL AS varchar(100)) AS zona, " &
+                           "v.sucursal AS TXD FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
+                           " ORDER BY T1.fecha_documento, T1.idtransaccion, T1.secuencia", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1), "@p", IdPersona)
+    End Function
+
+    ''' <summary>Sales lines between the dates (cadenaX over the lines, the customer, cadenaY over the row); the 3-argument form (B2B) takes
+    ''' its conditions over the row T1.</summary>
+    Public Shared Function DMVentasTXD(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object, Optional ByVal IdPersona As Integer = -1, Optional ByVal Filtro2 As Object = Nothing) As DataTable
+        If IdPersona < 0 Then Return Ventas(Desde, Hasta, Nothing, 0, Filtro)
+        Return Ventas(Desde, Hasta, Filtro, IdPersona, Filtro2)
+    End Function
+
+    Public Shared Function DMAnalisisXcanal(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object, ByVal IdPersona As Integer, ByVal Filtro2 As Object) As DataTable
+        Return Ventas(Desde, Hasta, Filtro, IdPersona, Filtro2)
+    End Function
+
+    Public Shared Function DMClientes(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object, ByVal IdPersona As Object, ByVal Filtro2 As Object) As DataTable
+        Return Ventas(Desde, Hasta, Filtro, CInt(Val(If(IdPersona, 0))), Filtro2)
+    End Function
+
+    ''' <summary>The customers who bought (idpersona, persona).</summary>
+    Public Shared Function DMVentas_TXDCliente() As DataTable
+        Return Datos.Tabla("SELECT DISTINCT p.idpersona, p.persona, p.numero_identidad FROM cabecera_documento c INNER JOIN persona p ON p.idpersona = c.idpersona ORDER BY p.persona")
+    End Function
+
+    ''' <summary>Warehouse movements between the dates (a: movement line, b: product); Filtro is given SQL over them.</summary>
+    Public Shared Function DMMovimiento(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
+        Return Datos.Tabla("SELECT a.*, b.producto, b.producto2, b.codigo_barras, b.codigo_padre, b.categoria, b.linea, b.sublinea, b.marca, b.temporada, b.coleccion, b.origen, " &
+            "al.almacen, ad.almacen AS almacen_destino, e.empresa FROM (SELECT k.idkardex, k.idempresa, k.idalmacen, k.idalmacen_destino, k.idmovimiento, k.tipo_movimiento, k.fecha, k.glosa, " &
+            "CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS doc_alm, k.idtransaccion, d.codigo_producto, " &
+            "CASE WHEN k.tipo_movimiento = 'I' THEN d.cantidad ELSE 0 END AS ingresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS salidas, " &
+            "CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END AS saldo, d.costo_movimiento FROM kardex k INNER JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
+            "WHERE k.fecha >= @d AND k.fecha < @h) a LEFT JOIN (SELECT p.*, p.codigo_categoria AS idcategoria FROM producto p) b ON b.codigo_producto = a.codigo_producto " &
+            "LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen ad ON ad.idalmacen = a.idalmacen_destino LEFT JOIN empresa e ON e.idempresa = a.idempresa WHERE 1 = 1" &
+            Datos.Filtro(Filtro) & " ORDER BY a.fecha, a.idkardex", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1))
+    End Function
+
+    ''' <summary>Depth of the assortment: per branch and product, units and amount sold between the dates.</summary>
+    Public Shared Function DMProfundidad(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Return Datos.Tabla("SELECT v.sucursal, v.marca, v.categoria, v.linea, v.codigo_producto, v.producto, SUM(v.cantidad) AS cantidad, SUM(v.importe_total) AS importe_total, " &
+                           "COUNT(DISTINCT v.idtransaccion) AS tickets FROM (" & Lineas & ") v GROUP BY v.sucursal, v.marca, v.categoria, v.linea, v.codigo_producto, v.producto " &
+                           "ORDER BY v.sucursal, v.producto", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1))
+    End Function
+
+    ''' <summary>Net sales per branch and category between the dates against the month's targets (ventas_meta).</summary>
+    Public Shared Function DBVentasMetas(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Dim d = ConsultasVentasCaja_BL.Dia(Desde)
+        Return Datos.Tabla("SELECT v.sucursal, v.categoria AS subcategoria, v.linea AS material, SUM(v.importe_subtotal) AS subtotal, COALESCE(MAX(m.meta), 0) AS meta FROM (" & Lineas & ") v " &
+                           "LEFT JOIN ventas_meta m ON m.idsucursal = v.idsucursal AND m.idcategoria = COALESCE(v.idcategoria, 0) AND m.anio = @anio AND m.mes = @mes " &
+                           "GROUP BY v.sucursal, v.categoria, v.linea ORDER BY v.sucursal, v.categoria", "@d", d, "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1), "@anio", d.Year, "@mes", d.Month)
+    End Function
+
+    ''' <summary>The company's products sold with their lowest and highest unit cost (MINSOLES, MAXSOLES).</summary>
+    Public Function DMVentas_CostoMinimo(ByVal IdEmpresa As Object) As DataTable
+        Return Datos.Tabla("SELECT c.idempresa AS IDEMPRESA, l.codigo_producto AS CODIGO_PRODUCTO, p.producto AS PRODUCTO, MIN(l.costo_unitario) AS MINSOLES, MAX(l.costo_unitario) AS MAXSOLES " &
+                           "FROM detalle_documento l INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
+                           "WHERE c.idempresa = @e AND c.codigo_estado <> '05' GROUP BY c.idempresa, l.codigo_producto, p.producto ORDER BY l.codigo_producto", "@e", CInt(Val(If(IdEmpresa, 0))))
+    End Function
+
+    ''' <summary>The company's lines sold with their cost, for the costing screen (Costo_Unitario_Cocinado is the cost to set).</summary>
+    Public Function DMVentasCostosP(ByVal IdEmpresa As Object) As DataTable
+        Return Datos.Tabla("SELECT c.idempresa, e.empresa, c.idtransaccion, l.secuencia, c.fecha_documento, c.numero_documento, l.codigo_producto, p.producto, l.cantidad, " &
+                           "l.costo_unitario, l.costo_unitario AS Costo_Unitario_Cocinado, l.cantidad * l.costo_unitario AS costo_venta FROM detalle_documento l " &
+                           "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
+                           "LEFT JOIN empresa e ON e.idempresa = c.idempresa WHERE c.idempresa = @e AND c.codigo_estado <> '05' ORDER BY c.fecha_documento", "@e", CInt(Val(If(IdEmpresa, 0))))
+    End Function
+
+    ''' <summary>Sets the unit cost of the company's lines of the product sold between the dates.</summary>
+    Public Sub DMVentasActualiza(ByVal IdEmpresa As Object, ByVal Codigo_Producto As Object, ByVal Costo As Object, ByVal Desde As Object, ByVal Hasta As Object)
+        Datos.Ejecutar("UPDATE detalle_documento SET costo_unitario = @costo WHERE codigo_producto = @p AND idtransaccion IN (SELECT idtransaccion FROM cabecera_documento " &
+                       "WHERE idempresa = @e AND fecha_documento >= @d AND fecha_documento < @h)", "@costo", CDec(Val(If(Costo, 0))), "@p", CStr(If(Codigo_Producto, "")),
+                       "@e", CInt(Val(If(IdEmpresa, 0))), "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1))
+    End Sub
+
+End Class

@@ -1,0 +1,111 @@
+''' <summary>Inventory jobs through the calls their screens make: warehouse documents, stock queries, requirements, separations, counts.</summary>
+Public Class InventarioTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    ''' <summary>A new warehouse (as the warehouse screen saves it) and a product code of its own.</summary>
+    Private Shared Function Almacen(ByRef Producto As String) As Integer
+        Producto = "T" & New Random().Next(100000000, 999999999).ToString()
+        Dim BE As New Almacen_BE With {.Almacen = "ALMACEN PRUEBA " & Producto, .Abreviado = "PRU", .empresas = New List(Of Empresa_BE)({New Empresa_BE With {.IdEmpresa = 1}})}
+        Assert.True(Almacen_BL.Nuevo(BE, "1,2", "", Nothing, Nothing, Nothing))
+        Return BE.IdAlmacen
+    End Function
+
+    ''' <summary>An entry (movement 1, document 007) or exit (movement 2, document 008) of one line, as the warehouse document screen saves it.</summary>
+    Private Shared Function Parte(IdAlmacen As Integer, Entrada As Boolean, Producto As String, Cantidad As Decimal, Fecha As Date,
+                                  Optional Costo As Decimal = 0, Optional Req As Requerimiento_Kardex_BE = Nothing) As Integer
+        Dim BE As New Kardex_BE With {.IdAlmacen = IdAlmacen, .IdMovimiento = If(Entrada, 1, 2), .Codigo_Documento = If(Entrada, "007", "008"), .Fecha = Fecha,
+            .Codigo_Moneda = "01", .Glosa = "PRUEBA", .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = Producto, .Cantidad = Cantidad,
+            .Costo_Movimiento = Costo, .IdRequerimiento = If(Req Is Nothing, 0, Req.IdRequerimiento)}})}
+        Dim id = Kardex_BL.Nuevo(BE, Nothing, Nothing, Req, Nothing)
+        Assert.True(id > 0)
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub Ingreso_y_salida_quedan_en_el_stock_y_el_kardex()
+        Dim p As String = Nothing, a = Almacen(p)
+        Dim ingreso = Parte(a, True, p, 10, Now.AddMinutes(-1), 5)
+        Dim salida = Parte(a, False, p, 4, Now)
+        Assert.Equal(6D, Kardex_BL.buscarStock(p, a))
+        Assert.Equal("S", Kardex_BL.Obtener_Cabecera(salida).Tipo_movimiento)
+        Assert.Equal(1, Kardex_BL.Obtener_Cabecera(ingreso).Numero_Documento)
+        Assert.Equal("2", Almacen_BL.Obtener_Numero_Documento("E", a))
+        Dim kardex = ConsultasStock_BL.Kardex_Producto(Today, Today, a, p, "01")
+        Assert.Equal({10D, 6D}, kardex.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("saldo"))))
+        Assert.True(ConsultasStock_BL.Kardex_Producto_Recalculo(p, a, Today, Today))
+        Assert.Equal(5D, CDec(Kardex_BL.Listar_Todos_Detalles(salida, a).Rows(0)("costo_movimiento")))
+        Assert.True(Kardex_BL.Anula(salida, 0, "008", a, 0))
+        Assert.Equal(10D, Kardex_BL.buscarStock(p, a))
+    End Sub
+
+    <Fact>
+    Public Sub Stock_por_criterios_y_a_una_fecha()
+        Dim p As String = Nothing, a = Almacen(p)
+        Parte(a, True, p, 10, Today.AddDays(-5))
+        Parte(a, False, p, 3, Now)
+        Dim alaFecha = ConsultasStock_BL.StockFecha(a, "", "", "", "", p, eTipoBusqueda.Codigo, Today.AddDays(-1), "N", "", False, False)
+        Assert.Equal(10D, CDec(alaFecha.Rows(0)("stock_fecha")))
+        Dim hoy = ConsultasStock_BL.Listar_Saldos_Almacen(a, "", Nothing, Nothing, Nothing, p, eTipoBusqueda.Codigo, False, "N", False, False)
+        Assert.Equal(p, hoy.Rows(0)("codigo_producto"))
+        Assert.Equal(7D, CDec(hoy.Rows(0)("saldo")))
+        Assert.Empty(ConsultasStock_BL.StockFecha(a, "", "", "", "", p, eTipoBusqueda.Codigo, Today.AddDays(-6), "N", "", False, False).Rows)
+    End Sub
+
+    <Fact>
+    Public Sub Requerimiento_se_atiende_y_se_recepciona()
+        Dim p As String = Nothing, a = Almacen(p)
+        Parte(a, True, p, 10, Now.AddMinutes(-1))
+        Dim BE As New Requerimiento_Kardex_BE With {.IdAlmacen = a, .Codigo_Documento = "RQ", .Area_Trabajo = "LOGISTICA", .Obs = "PRUEBA",
+            .Detalles = New List(Of Requerimiento_Kardex_BE.DetalleBE)({New Requerimiento_Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = 4}})}
+        Dim id = Requerimiento_Kardex_BL.Nuevo(BE)
+        Assert.True(id > 0)
+        Dim fila = Requerimiento_Kardex_BL.Listar_Todos_Cabecera(DateTime.MinValue, DateTime.MinValue, "r.idrequerimiento = " & id).Rows(0)
+        Assert.Equal("03", fila("codigo_estado"))
+        Assert.True(Requerimiento_Kardex_BL.Aprueba(id, fila("idauditoria"), "OK"))
+        Dim req = Requerimiento_Kardex_BL.Obtener_Cabecera(id)
+        Assert.Equal("S", req.Flag_Aprobado)
+        Parte(a, False, p, 4, Now, 0, req)
+        Dim det = Requerimiento_Kardex_BL.Listar_Todos_Detalles(id).Rows(0)
+        Assert.Equal(4D, CDec(det("cantidad_atendida")))
+        Assert.Equal(6D, CDec(det("stock")))
+        Assert.True(Requerimiento_Kardex_BL.Recepciona(id, req.IdAuditoria, "RECIBIDO"))
+        req = Requerimiento_Kardex_BL.Obtener_Cabecera(id)
+        Assert.Equal("S", req.Flag_Recepcionado)
+        Assert.Equal("15", req.Codigo_Estado)
+    End Sub
+
+    <Fact>
+    Public Sub Separacion_aparta_stock_y_anularla_lo_libera()
+        Dim p As String = Nothing, a = Almacen(p)
+        Parte(a, True, p, 10, Now.AddMinutes(-1))
+        Dim detalle = SeparacionStock_BL.Buscar_Detalle("b.idseparacion = 0")
+        Dim r = detalle.NewRow() : r("codigo_producto") = p : r("cantidad") = 4 : detalle.Rows.Add(r)
+        Dim BE As New SeparacionStock_BE With {.IDSEPARACION_TIPO = 1, .GLOSA = "PRUEBA"}
+        Assert.True(SeparacionStock_BL.Nuevo(BE, detalle))
+        Assert.True(SeparacionStock_BL.BuscarEnSeparacion(p, Today))
+        Assert.Equal(6, SeparacionStock_BL.BuscarEnAlmacen(p))
+        Assert.Equal(6D, Kardex_BL.buscarStockDisponible(p, a))
+        Dim cab = SeparacionStock_BL.Buscar_Cabecera(BE, Today, Today).Select("IDSEPARACION = " & BE.IDSEPARACION)(0)
+        Assert.True(SeparacionStock_BL.Anular(BE.IDSEPARACION, cab("IDAUDITORIA")))
+        Assert.False(SeparacionStock_BL.BuscarEnSeparacion(p, Today))
+        Assert.Equal(10, SeparacionStock_BL.BuscarEnAlmacen(p))
+    End Sub
+
+    <Fact>
+    Public Sub Toma_de_inventario_guarda_lo_contado_y_el_stock_del_sistema()
+        Dim p As String = Nothing, a = Almacen(p)
+        Parte(a, True, p, 10, Now.AddMinutes(-1))
+        Dim BE As New TomaInventario_BE With {.Codigo_Almacen = a.ToString(), .Fecha = Today, .Glosa = "CONTEO",
+            .Detalles = New List(Of TomaInventario_BE.DetalleBE)({New TomaInventario_BE.DetalleBE With {.Secuencia = 1, .Codigo_Producto = p, .Cantidad = 8}})}
+        Assert.True(TomaInventario_BL.Nuevo(BE))
+        Assert.Equal("CONTEO", TomaInventario_BL.Obtener_Cabecera(BE.Codigo_Inventario, a.ToString()).Glosa)
+        Dim linea = TomaInventario_BL.Listar_Todos_Detalles(BE.Codigo_Inventario, a.ToString()).Rows(0)
+        Assert.Equal(8D, CDec(linea("cantidad")))
+        Assert.Equal(10D, CDec(linea("cantidad_sistema")))
+        Assert.Equal(-2D, CDec(linea("diferencia")))
+    End Sub
+
+End Class

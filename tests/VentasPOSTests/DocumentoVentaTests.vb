@@ -1,0 +1,31 @@
+''' <summary>The quick sale: recorded with its payment forms under the register's series, and listed back by the edit screen's calls.</summary>
+Public Class DocumentoVentaTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    <Fact>
+    Public Sub Venta_rapida_se_numera_y_se_lista_con_sus_formas_de_pago()
+        Dim BE = Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 50), Venta.Pago("002", "01", 68))
+        Dim id = DocumentoVenta_BL.NuevoComercial(BE, New Kardex_BE, New Movimiento_Cuenta_Banco_BE)
+        Assert.True(id > 0)
+        Dim leido = DocumentoVenta_BL.ObtenerCabecera(id, "")
+        Assert.StartsWith("B001-", leido.Documento)
+        Assert.Equal(118D, leido.Importe_Total)
+        Dim siguiente = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10)), Nothing, Nothing)
+        Assert.Equal(leido.Numero_Documento + 1, DocumentoVenta_BL.ObtenerCabecera(siguiente, "").Numero_Documento)
+        Dim pagos = DocumentoVenta_BL.Listar_Todos_Movimientos("2", id, Nothing, Nothing)
+        Assert.Equal({"EFECTIVO", "VISA"}, pagos.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("forma_pagoventa"))))
+        Assert.Equal("JEAN CLASICO AZUL 30", DocumentoVenta_BL.Listar_Todos_Detalles(id).Rows(0)("producto"))
+        Assert.Equal(id, DocumentoVenta_BL.ObtenerCabecera_Documento("03", leido.Numero_Documento, leido.Numero_Serie, "CODIGO_ESTADO<>'05'").Idtransaccion)
+    End Sub
+
+    <Fact>
+    Public Sub Documento_sin_serie_no_se_graba()
+        Dim BE = Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10))
+        BE.Codigo_Documento = "99"
+        Assert.Equal(0, DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing))
+    End Sub
+
+End Class

@@ -1,0 +1,39 @@
+''' <summary>Consumption vouchers and gift cards: issued, then redeemed as payment forms of a quick sale.</summary>
+Public Class ValesGiftCardTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    <Fact>
+    Public Sub Vale_emitido_se_canjea_una_sola_vez()
+        Dim vale As New ValesConsumo_BE With {.idpersona = 3, .acreedor = "PEREZ GOMEZ JUAN", .importe = 20, .idmotivo = 1, .fecha_emision = Today,
+                                              .fecha_caducidad = Today.AddMonths(1), .flag_automatico = "N", .cantidad_vales = 1}
+        Assert.True(ValesConsumo_BL.nuevo(vale))
+        Dim BL As New ValesConsumo_BL
+        Dim leido = BL.traerPorNumero(vale.numero_vale, 3, "flag_aplicado='N' and flag_automatico='N'")
+        Assert.Equal(20D, leido.importe)
+        Dim pago = Venta.Pago("012", "01", 20)
+        pago.idvale = leido.idvale
+        Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(20, Today, "0001", pago), Nothing, Nothing)
+        Assert.Equal(id, BL.traerPorIDTransaccion(id).Rows(0)("idtransaccion_aplicacion"))
+        Assert.Null(BL.traerPorNumero(vale.numero_vale, 3, "flag_aplicado='N' and flag_automatico='N'"))
+        Assert.ThrowsAny(Of Exception)(Function() DocumentoVenta_BL.NuevoComercial(Venta.Nueva(20, Today, "0001", pago), Nothing, Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub Gift_card_vendida_paga_hasta_su_saldo()
+        Dim tarjeta = "GC" & New Random().Next(10000000, 99999999).ToString()
+        Assert.True(Gift_Pos_BL.Nuevo(New Gift_Pos_BE With {.Gift_Card = tarjeta, .Nombre = "BENEFICIARIO PRUEBA", .Importe = 100, .Codigo_Moneda = "01"}, 0, Nothing))
+        Dim BE = Venta.Nueva(60, Today, "0001", Venta.Pago("011", "01", 60))
+        BE.Movimientos(0).Gift_Card = tarjeta
+        Dim consumo As New Gift_Card_Sede_Central_BE With {.Detalles = New List(Of Gift_Card_Sede_Central_BE.DetalleBE) From {
+            New Gift_Card_Sede_Central_BE.DetalleBE With {.Codigo_Gift = tarjeta, .Importe = 60, .Factor = -1, .Beneficiario = Gift_Pos_BL.Obtener(tarjeta).Nombre}}}
+        Assert.True(DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing, Nothing, Nothing, consumo) > 0)
+        Dim GC = Gift_Card_Sede_Central_BL.Obtener_Cabecera(tarjeta, ConfigurationManager.AppSettings("conexion_central"))
+        Assert.Equal(40D, GC.Ingresos - GC.Egresos)
+        Assert.ThrowsAny(Of Exception)(Function() DocumentoVenta_BL.NuevoComercial(Venta.Nueva(60, Today, "0001", Venta.Pago("011", "01", 60)), Nothing, Nothing, Nothing, Nothing, consumo))
+        Assert.Equal(2, Gift_Card_Sede_Central_BL.ListaDetalle(tarjeta).Rows.Count)
+    End Sub
+
+End Class
