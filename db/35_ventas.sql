@@ -39,7 +39,9 @@ CREATE TABLE IF NOT EXISTS mb_demo.detalle_documento (
     idmotor int DEFAULT 0, idmotor2 int DEFAULT 0, importe_subtotal numeric(18,2) DEFAULT 0, importe_impuesto numeric(18,2) DEFAULT 0, importe_total numeric(18,2) DEFAULT 0,
     importe_icbper numeric(18,2) DEFAULT 0, costo_unitario numeric(18,4) DEFAULT 0, codigo_vendedor int DEFAULT 0, glosa_descuento varchar(250),
     flag_inafecto varchar(1) DEFAULT 'N', flag_icbper varchar(1) DEFAULT 'N', flag_consignacion varchar(1), flag_dscto_preferencial varchar(1), idliquidacion int DEFAULT 0,
-    codigo_unimed_sunat varchar(10), codigogs1 varchar(50), PRIMARY KEY (idtransaccion, secuencia));
+    codigo_unimed_sunat varchar(10), codigogs1 varchar(50));
+-- no key on (idtransaccion, secuencia): the stores' messages (DocumentoVentaAsincrono_BL) may bring lines without their sequence
+CREATE INDEX IF NOT EXISTS detalle_documento_idtransaccion ON mb_demo.detalle_documento (idtransaccion, secuencia);
 CREATE TABLE IF NOT EXISTS mb_demo.detalle_documento_descuento (
     idtransaccion int NOT NULL, secuencia int NOT NULL, idcampania int DEFAULT 0, codigo_producto varchar(30), cantidad numeric(18,4) DEFAULT 0,
     importe_descuento numeric(18,2) DEFAULT 0, idmotor int DEFAULT 0, idmotor2 int DEFAULT 0, porcentaje1 numeric(18,4) DEFAULT 0, porcentaje2 numeric(18,4) DEFAULT 0,

@@ -79,18 +79,18 @@ Public Class DatosComplementariosTrabajadorEdit
 
             ' These combos hold only the text, so each entry's position stands for its id. Grabar
             ' maps a position back to an id through a list read in the same order.
-            Dim ListaArea() As Object = (From d As DataRow In Area_BL.Listar_Todos("") Select d("AREA").ToString).ToArray
-            Dim ListaCargo() As Object = (From d As DataRow In Cargo_BL.Listar_Todos("") Select d("CARGO").ToString).ToArray
-            Dim ListaDivision() As Object = (From d As DataRow In Division_BL.Listar_Todos("") Select d("DIVISION").ToString).ToArray
-            Dim ListaGerencia() As Object = (From d As DataRow In Gerencia_BL.Listar_Todos("") Select d("GERENCIA").ToString).ToArray
+            Dim ListaArea() As Object = (From d As DataRow In Area_BL.Listar_Todos("") Select s = d("AREA").ToString).ToArray
+            Dim ListaCargo() As Object = (From d As DataRow In Cargo_BL.Listar_Todos("") Select s = d("CARGO").ToString).ToArray
+            Dim ListaDivision() As Object = (From d As DataRow In Division_BL.Listar_Todos("") Select s = d("DIVISION").ToString).ToArray
+            Dim ListaGerencia() As Object = (From d As DataRow In Gerencia_BL.Listar_Todos("") Select s = d("GERENCIA").ToString).ToArray
 
-            Dim ListaEmpresa() As Object = (From d As DataRow In Empresa_BL.Listar_Todos Select d("EMPRESA").ToString).ToArray
-            Dim ListaEstado() As Object = (From d As DataRow In Estado_BL.Listar_Activo_E_Inactivo Select d("ESTADO").ToString).ToArray
+            Dim ListaEmpresa() As Object = (From d As DataRow In Empresa_BL.Listar_Todos Select s = d("EMPRESA").ToString).ToArray
+            Dim ListaEstado() As Object = (From d As DataRow In Estado_BL.Listar_Activo_E_Inactivo Select s = d("ESTADO").ToString).ToArray
 
 
-            Dim ListaSede() As Object = (From d As DataRow In Sede_BL.Listar_Trabajador_Sede("") Select d("SEDE").ToString).ToArray
+            Dim ListaSede() As Object = (From d As DataRow In Sede_BL.Listar_Trabajador_Sede("") Select s = d("SEDE").ToString).ToArray
 
-            Dim ListaModalidad() As Object = (From d As DataRow In Modalidad_BL.Listar_Todos("") Select d("modalidad").ToString).ToArray
+            Dim ListaModalidad() As Object = (From d As DataRow In Modalidad_BL.Listar_Todos("") Select s = d("modalidad").ToString).ToArray
 
 
             BEP = Persona_BL.Obtener(Id_Registro)
@@ -365,12 +365,12 @@ Public Class DatosComplementariosTrabajadorEdit
             ' These lists are read again here and indexed by SelectedIndex. They must keep the
             ' same row order as the lists that filled the combos in Inicio, or the wrong id is
             ' stored.
-            Dim ListaArea() As Object = (From d As DataRow In Area_BL.Listar_Todos("") Select d("IDAREA").ToString).ToArray
-            Dim ListaCargo() As Object = (From d As DataRow In Cargo_BL.Listar_Todos("") Select d("IDCARGO").ToString).ToArray
-            Dim ListaEstado() As Object = (From d As DataRow In Estado_BL.Listar_Todos Select d("CODIGO_ESTADO").ToString).ToArray
-            Dim ListaEmpresa() As Object = (From d As DataRow In Empresa_BL.Listar_Todos Select d("IDEMPRESA").ToString).ToArray
-            Dim ListaSede() As Object = (From d As DataRow In Sede_BL.Listar_Trabajador_Sede("") Select d("IDSEDE").ToString).ToArray
-            Dim ListaModalidad() As Object = (From d As DataRow In Modalidad_BL.Listar_Todos("") Select d("idmodalidad").ToString).ToArray
+            Dim ListaArea() As Object = (From d As DataRow In Area_BL.Listar_Todos("") Select s = d("IDAREA").ToString).ToArray
+            Dim ListaCargo() As Object = (From d As DataRow In Cargo_BL.Listar_Todos("") Select s = d("IDCARGO").ToString).ToArray
+            Dim ListaEstado() As Object = (From d As DataRow In Estado_BL.Listar_Todos Select s = d("CODIGO_ESTADO").ToString).ToArray
+            Dim ListaEmpresa() As Object = (From d As DataRow In Empresa_BL.Listar_Todos Select s = d("IDEMPRESA").ToString).ToArray
+            Dim ListaSede() As Object = (From d As DataRow In Sede_BL.Listar_Trabajador_Sede("") Select s = d("IDSEDE").ToString).ToArray
+            Dim ListaModalidad() As Object = (From d As DataRow In Modalidad_BL.Listar_Todos("") Select s = d("idmodalidad").ToString).ToArray
 
 
             BE.IdPersona = Id_Registro

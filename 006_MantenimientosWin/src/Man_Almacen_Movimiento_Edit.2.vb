@@ -71,11 +71,11 @@ Partial Public Class Man_Almacen_Movimiento_Edit
             ' The inverse of an exit ("S") must be an entry, so the list shows entries ("E"), and
             ' the reverse. Valuing and transfer can only be set on exits.
             If rgEntradaSalida.EditValue = "S" Then
-                cbMovInverso.Properties.DataSource = Lista_CB("E")
+                cbMovInverso.Properties.DataSource = Almacen_Movimiento_BL.Lista_CB("E")
                 chValorizar.Enabled = True
                 chTranferencia.Enabled = True
             Else
-                cbMovInverso.Properties.DataSource = Lista_CB("S")
+                cbMovInverso.Properties.DataSource = Almacen_Movimiento_BL.Lista_CB("S")
                 chValorizar.Enabled = False
                 chTranferencia.Enabled = False
             End If
@@ -240,14 +240,14 @@ Partial Public Class Man_Almacen_Movimiento_Edit
             ' The form closes only after a successful save. On failure it stays open with the
             ' entered data so the user can retry.
             If _IdRegistro = 0 Then
-                If Nuevo(BE) Then
+                If Almacen_Movimiento_BL.Nuevo(BE) Then
                     AlertControl1.Show(Me, "Nuevo Registro", "Se grabo el nuevo Movimiento: " & txtDesc.EditValue, "Ok", My.Resources.ok)
                     Me.Salir()
                 Else
                     AlertControl1.Show(Me, "Error", "No se grabo el registro", "error", My.Resources.problema)
                 End If
             Else
-                If Actualiza(BE) Then
+                If Almacen_Movimiento_BL.Actualiza(BE) Then
                     AlertControl1.Show(Me, "Actualizacion de Registro", "Se actualizo el Movimiento: " & txtDesc.EditValue, "Ok", My.Resources.ok)
                     Me.Salir()
                 Else

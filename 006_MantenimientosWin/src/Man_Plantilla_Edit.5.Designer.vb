@@ -1,3 +1,5 @@
+Imports DevExpress.XtraPrinting.Preview
+Imports DevExpress.XtraReports.UserDesigner
 Partial Class Man_Plantilla_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 

@@ -183,7 +183,7 @@ Partial Public Class Man_Producto
                     Actualizar()
                 End If
             Case eCredencial.Rallavia
-                Dim frmProducto As New ProductoEdit
+                Dim frmProducto As New Man_Producto_Edit
                 frmProducto.Id_Registro = ""
                 frmProducto.ShowDialog()
                 ' For this credential the list refreshes after the dialog whatever its outcome.
@@ -217,7 +217,7 @@ Partial Public Class Man_Producto
             If (Not codigo_producto = "") Then
                 Select Case CredencialSistema
                     Case eCredencial.Rallavia
-                        Dim frmProducto As New ProductoEdit
+                        Dim frmProducto As New Man_Producto_Edit
                         frmProducto.Id_Registro = codigo_producto
                         frmProducto.ShowDialog()
                     Case eCredencial.Elrerix
@@ -239,7 +239,7 @@ Partial Public Class Man_Producto
                 If Not codigo_producto = "" Then
                     Select Case CredencialSistema
                         Case eCredencial.Rallavia
-                            Dim frmProducto As New ProductoEdit
+                            Dim frmProducto As New Man_Producto_Edit
                             frmProducto.Id_Registro = codigo_producto
                             frmProducto.ShowDialog()
                             ' Tag "1" is how the edit forms report a save. Without it the grid is
@@ -280,7 +280,7 @@ Partial Public Class Man_Producto
 
                 Select Case CredencialSistema
                     Case eCredencial.Rallavia
-                        Dim frmProducto As New ProductoEdit
+                        Dim frmProducto As New Man_Producto_Edit
                         frmProducto.Id_Registro = GridView1.GetFocusedRowCellValue("codigo_producto")
                         frmProducto.ShowDialog()
                     Case Else

@@ -34,9 +34,9 @@ Public Class Tran_Centro_Costo
         Try
             ValidaUsuario()
             ' Combo item positions match ListarTipoFactor rows, and Actualizar relies on this.
-            Dim aTipoFactor As Object() = (From d In Compra_Orden_BL.ListarTipoFactor Select d("FACTOR").ToString).ToArray
+            Dim aTipoFactor As Object() = (From d In Compra_Orden_BL.ListarTipoFactor Select s = d("FACTOR").ToString).ToArray
             cbTipoFactor.Properties.Items.AddRange(aTipoFactor)
-            Dim aGrupo As Object() = (From d In Compra_Orden_BL.ListarGrupo Select d("DESCRIPCION").ToString).ToArray
+            Dim aGrupo As Object() = (From d In Compra_Orden_BL.ListarGrupo Select s = d("DESCRIPCION").ToString).ToArray
             cbGrupo.Properties.Items.AddRange(aGrupo)
             checkGrupo.Checked = False
             cbGrupo.Enabled = False
@@ -50,8 +50,8 @@ Public Class Tran_Centro_Costo
         Try
             ' Items in cbGrupo show DESCRIPCION, but the value sent for the group is CENTRO_COSTO
             ' from the same position in ListarGrupo.
-            Dim aGrupo As Object() = (From d In Compra_Orden_BL.ListarGrupo Select d("CENTRO_COSTO").ToString).ToArray
-            Dim aId As Object() = (From d In Compra_Orden_BL.ListarTipoFactor Select d("IDFACTOR").ToString).ToArray
+            Dim aGrupo As Object() = (From d In Compra_Orden_BL.ListarGrupo Select s = d("CENTRO_COSTO").ToString).ToArray
+            Dim aId As Object() = (From d In Compra_Orden_BL.ListarTipoFactor Select s = d("IDFACTOR").ToString).ToArray
             If (checkGrupo.Checked) Then
                 cbGrupo.Enabled = True
             Else

@@ -58,9 +58,9 @@ Partial Public Class Tran_Documento_Venta_Edit
                                     ' discount of 16.
                                     Dim menorP As Decimal = TB.Compute("max(precio_unitario)", "")
                                     Dim arrM() As DataRow = TB.Select("precio_unitario<" & menorP)
-                                    For Each dr In arrM
-                                        dr("flag_promocion") = "S"
-                                        descuento_promociones = descuento_promociones + dr("precio_unitario")
+                                    For Each drP As DataRow In arrM
+                                        drP("flag_promocion") = "S"
+                                        descuento_promociones = descuento_promociones + drP("precio_unitario")
                                     Next
                                     Dim val As Integer = TB.Compute("count(flag_promocion)", "flag_promocion='S'")
                                     ' When every row has the same price, no row is below the
@@ -68,31 +68,31 @@ Partial Public Class Tran_Documento_Venta_Edit
                                     ' instead.
                                     If val = 0 Then
                                         Dim cont As Integer = 0
-                                        For Each dr As DataRow In TB.Rows
+                                        For Each drP As DataRow In TB.Rows
                                             cont += 1
                                             If cont >= arrTemp(0) Then
                                             Else
-                                                dr("flag_promocion") = "S"
-                                                descuento_promociones = descuento_promociones + dr("precio_unitario")
+                                                drP("flag_promocion") = "S"
+                                                descuento_promociones = descuento_promociones + drP("precio_unitario")
                                             End If
                                         Next
                                     End If
                                 Case "3x1"
                                     Dim menorP As Decimal = TB.Compute("max(precio_unitario)", "")
                                     Dim arrM() As DataRow = TB.Select("precio_unitario<" & menorP)
-                                    For Each dr In arrM
-                                        dr("flag_promocion") = "S"
-                                        descuento_promociones = descuento_promociones + dr("precio_unitario")
+                                    For Each drP As DataRow In arrM
+                                        drP("flag_promocion") = "S"
+                                        descuento_promociones = descuento_promociones + drP("precio_unitario")
                                     Next
                                     Dim val As Integer = TB.Compute("count(flag_promocion)", "flag_promocion='S'")
                                     If val = 0 Then
                                         Dim cont As Integer = 0
-                                        For Each dr As DataRow In TB.Rows
+                                        For Each drP As DataRow In TB.Rows
                                             cont += 1
                                             If cont >= arrTemp(0) Then
                                             Else
-                                                dr("flag_promocion") = "S"
-                                                descuento_promociones = descuento_promociones + dr("precio_unitario")
+                                                drP("flag_promocion") = "S"
+                                                descuento_promociones = descuento_promociones + drP("precio_unitario")
                                             End If
                                         Next
                                     ElseIf val = 1 Then
@@ -100,12 +100,12 @@ Partial Public Class Tran_Documento_Venta_Edit
                                         ' Unflagged rows are then added only until arrTemp(0) − 1
                                         ' rows are flagged in total.
                                         Dim cont As Integer = 1
-                                        For Each dr In TB.Select("flag_promocion<>'S'")
+                                        For Each drP As DataRow In TB.Select("flag_promocion<>'S'")
                                             cont += 1
                                             If cont >= arrTemp(0) Then
                                             Else
-                                                dr("flag_promocion") = "S"
-                                                descuento_promociones = descuento_promociones + dr("precio_unitario")
+                                                drP("flag_promocion") = "S"
+                                                descuento_promociones = descuento_promociones + drP("precio_unitario")
                                             End If
                                         Next
                                     End If
@@ -113,9 +113,9 @@ Partial Public Class Tran_Documento_Venta_Edit
                                     ' All rows that share the lowest unit price are flagged.
                                     Dim menorP As Decimal = TB.Compute("min(precio_unitario)", "")
                                     Dim arrM() As DataRow = TB.Select("precio_unitario=" & menorP)
-                                    For Each dr In arrM
-                                        dr("flag_promocion") = "S"
-                                        descuento_promociones = descuento_promociones + dr("precio_unitario")
+                                    For Each drP As DataRow In arrM
+                                        drP("flag_promocion") = "S"
+                                        descuento_promociones = descuento_promociones + drP("precio_unitario")
                                     Next
                             End Select
                             ' Committing clears the row states, including those of amounts already

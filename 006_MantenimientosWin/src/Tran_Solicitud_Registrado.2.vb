@@ -137,17 +137,17 @@ Partial Public Class Tran_Solicitud_Registrado
             eEstado = General.TB_Estados.Select("codigo_estado='09'")
             ' id_color holds a 32-bit ARGB value, and only the first matching row is used. For
             ' example, -65536 (0xFFFF0000) gives opaque red.
-            GridView1.FormatConditions(0).Appearance.BackColor = Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
+            GridView1.FormatConditions(0).Appearance.BackColor = System.Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
             eEstado = General.TB_Estados.Select("codigo_estado='25'")
-            GridView1.FormatConditions(1).Appearance.BackColor = Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
+            GridView1.FormatConditions(1).Appearance.BackColor = System.Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
             eEstado = General.TB_Estados.Select("codigo_estado='10'")
-            GridView1.FormatConditions(2).Appearance.BackColor = Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
+            GridView1.FormatConditions(2).Appearance.BackColor = System.Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
             eEstado = General.TB_Estados.Select("codigo_estado='26'")
-            GridView1.FormatConditions(3).Appearance.BackColor = Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
+            GridView1.FormatConditions(3).Appearance.BackColor = System.Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
             eEstado = General.TB_Estados.Select("codigo_estado='05'")
-            GridView1.FormatConditions(4).Appearance.BackColor = Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
+            GridView1.FormatConditions(4).Appearance.BackColor = System.Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
             eEstado = General.TB_Estados.Select("codigo_estado='06'")
-            GridView1.FormatConditions(5).Appearance.BackColor = Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
+            GridView1.FormatConditions(5).Appearance.BackColor = System.Drawing.Color.FromArgb(eEstado(0).Item("id_color"))
             ' Colours are set before the data loads, so the first rows shown already use the
             ' status colours.
             Actualizar()

@@ -488,7 +488,7 @@ Partial Public Class VentaRapidaRetailEC
         ' without checking Tag. An existing customer gets the edit form, and the code is only
         ' applied when Tag is 1.
         If Aux_Codigo = ConfigurationManager.AppSettings("codigo_auxiliar_pos") Then
-            Dim frm As New Man_Cliente_EditEC
+            Dim frm As New Man_Cliente_Edit
             frm.ventaRapida = True
             frm.IdModulo = IdModulo
             frm.Height = 340

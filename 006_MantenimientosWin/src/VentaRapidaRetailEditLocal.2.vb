@@ -338,12 +338,12 @@ Partial Public Class VentaRapidaRetailEditLocal
         ' cumpleanio is compared as a "dd/MM" string against today's date.
         If (ConfigurationManager.AppSettings.Item("flag_saludo_onomastico_pos") = "S" And busGeneral.Tabla.Rows(0).Item("cumpleanio") <> "") Then
             If busGeneral.Tabla.Rows(0).Item("cumpleanio") = Now.Day.ToString("00") & "/" & Now.Month.ToString("00") Then
-                Dim FormOnomastico As New SPM.Onomastico()
+                Dim FormOnomastico As New Onomastico()
                 FormOnomastico.Cumpleanio = busGeneral.Tabla.Rows(0).Item("cumpleanio")
                 FormOnomastico.ShowDialog()
             ElseIf Now.Date > CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/" & Now.Year).Date Then
                 If (Math.Abs(DateDiff(DateInterval.Day, Now, CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/" & Now.Year)))) <= (ConfigurationManager.AppSettings("dias_antes_onomastico_pos")) Then
-                    Dim FormOnomastico As New SPM.Onomastico()
+                    Dim FormOnomastico As New Onomastico()
                     FormOnomastico.Cumpleanio = busGeneral.Tabla.Rows(0).Item("cumpleanio")
                     FormOnomastico.ShowDialog()
                 End If
@@ -351,7 +351,7 @@ Partial Public Class VentaRapidaRetailEditLocal
                 ' An upcoming birthday this year is checked against
                 ' dias_despues_onomastico_pos.
                 If (Math.Abs(DateDiff(DateInterval.Day, CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/" & Now.Year), Now))) <= (ConfigurationManager.AppSettings("dias_despues_onomastico_pos")) Then
-                    Dim FormOnomastico As New SPM.Onomastico()
+                    Dim FormOnomastico As New Onomastico()
                     FormOnomastico.Cumpleanio = busGeneral.Tabla.Rows(0).Item("cumpleanio")
                     FormOnomastico.ShowDialog()
                 End If

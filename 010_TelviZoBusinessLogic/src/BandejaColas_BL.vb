@@ -17,7 +17,7 @@ Public Class BandejaColas_BL
     ''' <summary>Pending store sales (tipo '3'), or the pending rows of the queue named, oldest first.</summary>
     Public Shared Function Listar_Todos_NUEVO(Optional ByVal Queue As String = Nothing) As DataTable
         Return Datos.Tabla("SELECT " & Columnas & " FROM torberio_queue.dbo.QUEUE_MQ a WHERE a.idqueue = '1' AND a.estado = '09' " &
-                           "AND ((@q IS NULL AND a.tipo = '3') OR a.queue = @q) ORDER BY a.secuencial", "@q", If(String.IsNullOrEmpty(Queue), Nothing, Queue))
+                           "AND ((CAST(@q AS varchar(150)) IS NULL AND a.tipo = '3') OR a.queue = @q) ORDER BY a.secuencial", "@q", If(String.IsNullOrEmpty(Queue), Nothing, Queue))
     End Function
 
     ''' <summary>Names of the queues with downloaded rows still pending.</summary>

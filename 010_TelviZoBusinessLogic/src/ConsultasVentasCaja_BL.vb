@@ -37,10 +37,10 @@ Public Class ConsultasVentasCaja_BL
             "@anul", Anulados, "@vp", VentaPersonal)
     End Function
 
-    ''' <summary>The documents issued between the dates per type and series: first and last number and the total.</summary>
+    ''' <summary>The documents issued between the dates per type and series: first and last number (Min, Max) and the total (imp).</summary>
     Public Shared Function CierreCaja_DocEmitidos_Mejorado(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
-        Return Datos.Tabla("SELECT c.codigo_documento, d.abreviado AS doc, c.numero_serie AS serie, MIN(c.numero_documento) AS del, MAX(c.numero_documento) AS al, " &
-            "SUM(CASE WHEN c.codigo_estado = '05' THEN 0 ELSE c.importe_total END) AS importe, COUNT(*) AS cantidad FROM cabecera_documento c " &
+        Return Datos.Tabla("SELECT c.codigo_documento, d.abreviado AS doc, c.numero_serie AS serie, MIN(c.numero_documento) AS ""Min"", MAX(c.numero_documento) AS ""Max"", " &
+            "SUM(CASE WHEN c.codigo_estado = '05' THEN 0 ELSE c.importe_total END) AS imp, COUNT(*) AS cantidad FROM cabecera_documento c " &
             "LEFT JOIN documento d ON d.codigo_documento = c.codigo_documento WHERE c.fecha_documento >= @d AND c.fecha_documento < @h AND c.cuenta_banco = @cta " &
             "GROUP BY c.codigo_documento, d.abreviado, c.numero_serie ORDER BY c.codigo_documento, c.numero_serie",
             "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@cta", ConfigurationManager.AppSettings("cuenta_banco"))
@@ -132,9 +132,10 @@ Public Class ConsultasVentasCaja_BL
             "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@s", CInt(Val(If(IdSucursal, 0))))
     End Function
 
-    Private Const Lineas As String = "SELECT c.documento, c.fecha_documento, c.usuario_creacion, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, l.cantidad, " &
-        "l.precio_unitario_real, l.precio_unitario, l.porcentaje_descuento, l.glosa_descuento, l.importe_total FROM detalle_documento l " &
-        "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto WHERE" & Valido
+    Private Const Lineas As String = "SELECT c.documento, c.fecha_documento, c.usuario_creacion, mo.abreviado AS mon, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, " &
+        "l.cantidad, l.precio_unitario_real, l.precio_unitario, l.porc_descuento_real, l.porcentaje_descuento, l.glosa_descuento, l.importe_total FROM detalle_documento l " &
+        "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
+        "LEFT JOIN moneda mo ON mo.codigo_moneda = c.codigo_moneda WHERE" & Valido
 
     Private Shared Function PorVendedor(Desde As Object, Hasta As Object, Donde As String, ParamArray p() As Object) As DataTable
         Dim par As New List(Of Object)({"@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1)})

@@ -20,7 +20,10 @@ Public Class DocumentoVenta_BL
         "d.porcentaje_descuento AS porc_descuento, d.porc_descuento_real, d.porcentaje_descuento1 AS porc_descuento1, d.porcentaje_descuento2 AS porc_descuento2, " &
         "d.importe_descuento1 AS descuento1, d.importe_descuento2 AS descuento2, d.importe_descuento, d.idmotor, d.idmotor2, d.importe_subtotal, d.importe_impuesto, " &
         "d.importe_total, d.importe_icbper, d.costo_unitario, d.costo_unitario AS costo_movimiento, d.codigo_vendedor, d.glosa_descuento, d.flag_inafecto, d.flag_icbper, " &
-        "d.flag_consignacion, d.flag_dscto_preferencial, d.idliquidacion, d.codigo_unimed_sunat, d.codigogs1 AS codigoGS1 " &
+        "d.flag_consignacion, d.flag_dscto_preferencial, d.idliquidacion, d.codigo_unimed_sunat, d.codigogs1 AS codigoGS1, " &
+        "p.codigo_padre, p.codigo_amarre, p.flag_no_kardex, p.flag_donacion, p.codigotemporada AS TemporadaIdItem, 0 AS TipoCompraIdItem, d.precio_unitario_real AS Precio, " &
+        "CAST(0 AS numeric(18,4)) AS Oferta, d.porcentaje_descuento AS Dscto, d.porcentaje_descuento, d.porcentaje_descuento AS porc_descuento_back, CAST('N' AS varchar(1)) AS flag_dscto, " &
+        "d.costo_unitario AS costo_movimientod, CAST(0 AS numeric(18,4)) AS stock, CAST(NULL AS timestamp) AS stock_fecha " &
         "FROM detalle_documento d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto"
 
     Friend Const Movimientos As String = "SELECT m.idtransaccion, m.idtransaccion AS codigo_movimiento_caja, m.secuencia_movimiento, m.fecha, m.codigo_forma_pagoventa, f.forma_pagoventa, " &
@@ -47,8 +50,8 @@ Public Class DocumentoVenta_BL
 
     ''' <summary>Registers a sale of the register: takes the next number of the document's series on the register (BE.Codigo_Banco /
     ''' Cuenta_Banco; a manual document keeps the number it brings), stores header, lines, discounts, payment forms and instalments,
-    ''' applies the vouchers paid with, moves the gift cards used, sells the gift card of BEGiftPos, issues the vouchers won (BEVale),
-    ''' moves the loyalty points (Puntos) and closes the collection ticket, all in one transaction; then the stock exit (BE_Kardex).
+    ''' applies the vouchers paid with, moves the gift cards used, records the cash taken (BE_Mov, a Movimiento_Cuenta_Banco_BE) in the register's account, sells the gift card of BEGiftPos, issues the vouchers won (BEVale),
+    ''' moves the loyalty points (Puntos), keeps the survey's answer and closes the collection ticket, all in one transaction; then the stock exit (BE_Kardex).
     ''' Returns the new idtransaccion, 0 when the document has no series.</summary>
     Public Shared Function NuevoComercial(ByVal BE As DocumentoVenta_BE, ByVal BE_Kardex As Kardex_BE, ByVal BE_Mov As Object,
                                           Optional ByVal BE_Cuotas As List(Of Movimiento_Caja_Venta_Cuotas_BE) = Nothing, Optional ByVal BEGiftPos As Gift_Pos_BE = Nothing,
@@ -99,6 +102,19 @@ Public Class DocumentoVenta_BL
             If Puntos IsNot Nothing AndAlso Puntos.idtarjeta > 0 Then
                 If BE.Puntos_ganados > 0 Then Puntos_BL.Mover(l, Puntos.idtarjeta, id, 1, BE.Puntos_ganados, BE.Importe_Total, Val(Puntos.porcentaje), doc)
                 If Val(Puntos.puntos_consumidos) > 0 Then Puntos_BL.Mover(l, Puntos.idtarjeta, id, 2, -Val(Puntos.puntos_consumidos), 0, Val(Puntos.porcentaje), doc)
+            End If
+            ' the customer's answer to the store's survey
+            If IdEncuesta > 0 Then
+                l.Ejecutar("INSERT INTO encuesta_respuesta (idencuesta, idpregunta, respuesta, fecha, idempresa, idsucursal, idtransaccion, idpersona, importe) " &
+                           "VALUES (@e, @p, @r, CURRENT_TIMESTAMP, @emp, @suc, @id, @per, @imp)", "@e", IdEncuesta, "@p", IdPregunta, "@r", Respuesta, "@emp", Datos.IdEmpresa(),
+                           "@suc", Datos.IdSucursal(), "@id", id, "@per", If(IdPe > 0, IdPe, BE.Idpersona), "@imp", BE.Importe_Total)
+            End If
+            ' the cash taken into the register's account (the screen's BE_Mov_CuentaBanco)
+            Dim caja = TryCast(BE_Mov, Movimiento_Cuenta_Banco_BE)
+            If caja IsNot Nothing AndAlso caja.Importe <> 0 AndAlso Not String.IsNullOrEmpty(caja.Cuenta_Banco) Then
+                caja.Codigo_Transaccion = id : caja.Codigo_Documento = BE.Codigo_Documento : caja.Documento = doc
+                If caja.Fecha.Year < 1753 Then caja.Fecha = BE.Fecha
+                Movimiento_Cuenta_Banco_BL.Grabar(l, caja, Nothing, True)
             End If
             If IdTicket > 0 Then
                 l.Ejecutar("UPDATE ticket_recaudacion SET idtransaccion = @id, codigo_estado = '12', nro_trx = @trx, nro_caja = @caja WHERE idticket = @t",
@@ -181,7 +197,7 @@ Public Class DocumentoVenta_BL
 
     Public Shared Function ObtenerCabecera(ByVal Codigo_Movimiento_Caja As Object, ByVal ConDetalle As Object) As DocumentoVenta_BE
         Dim BE = Llenar(Datos.Tabla(Cabecera & " WHERE c.idtransaccion = @id", "@id", CInt(Val(If(Codigo_Movimiento_Caja, 0)))))
-        If BE IsNot Nothing AndAlso CStr(If(ConDetalle, "")) = "S" Then Completar(BE)
+        If BE.Idtransaccion > 0 AndAlso CStr(If(ConDetalle, "")) = "S" Then Completar(BE)
         Return BE
     End Function
 
@@ -189,7 +205,7 @@ Public Class DocumentoVenta_BL
         Return ObtenerCabecera(Codigo_Movimiento_Caja, ConDetalle)
     End Function
 
-    ''' <summary>The document by type, number and series; Filtro is given SQL over the header (Nothing when none matches).</summary>
+    ''' <summary>The document by type, number and series; Filtro is given SQL over the header (an empty entity when none matches).</summary>
     Public Shared Function ObtenerCabecera_Documento(ByVal Codigo_Documento As Object, ByVal Numero_Documento As Object, ByVal Numero_Serie As Object, ByVal Filtro As Object) As DocumentoVenta_BE
         Return Llenar(Datos.Tabla(Cabecera & " WHERE c.codigo_documento = @doc AND c.numero_documento = @n AND c.numero_serie = @s" & Datos.Filtro(Filtro) & " ORDER BY c.idtransaccion DESC",
                                   "@doc", CStr(Codigo_Documento), "@n", CInt(Val(If(Numero_Documento, 0))), "@s", CInt(Val(If(Numero_Serie, 0)))))
@@ -346,7 +362,7 @@ Public Class DocumentoVenta_BL
     End Function
 
     Private Shared Function Llenar(dt As DataTable) As DocumentoVenta_BE
-        If dt.Rows.Count = 0 Then Return Nothing
+        If dt.Rows.Count = 0 Then Return New DocumentoVenta_BE ' the screens read Documento "" as "not found"
         Dim BE = Datos.Llenar(dt.Rows(0), New DocumentoVenta_BE)
         BE.Flag_pos_manual = CStr(If(dt.Rows(0)("flag_docmanual"), "N"))
         BE.Flag_DocManual = BE.Flag_pos_manual

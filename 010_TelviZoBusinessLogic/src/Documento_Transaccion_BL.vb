@@ -1,7 +1,7 @@
 Imports System.Collections.Generic
 
 ''' <summary>Wholesale sales documents (invoices, notes, letters to collect): the sales document tables cabecera_documento /
-''' detalle_documento with flag_pos 'N', their collections (documento_movimiento: what was received, by whom, on which
+''' detalle_documento with flag_pos 'N', their collections (movimiento_documento: what was received, by whom, on which
 ''' distribution order) and the receivables that follow (balance = total - collections not annulled), retentions.</summary>
 Public Class Documento_Transaccion_BL
 
@@ -10,7 +10,9 @@ Public Class Documento_Transaccion_BL
     Friend Const Cartera As String = "SELECT * FROM (SELECT a.idtransaccion, a.codigo_documento, c.abreviado AS abreviado, a.numero_serie, a.numero_documento, " &
         "a.documento, a.documento AS doc, a.documento AS comprobante, a.fecha_documento, a.fecha_documento AS fecha, a.fecha_documento AS fecha_emision, a.fecha_vencimiento, " &
         "a.fecha_vencimiento AS vencimiento, CAST(CURRENT_DATE - CAST(a.fecha_vencimiento AS date) AS int) AS dias_vence, a.fecha_creacion, a.idpersona, a.idpersona AS codigo_cliente, " &
-        "b.persona, b.persona AS nombre_cliente, b.nombre_comercial, b.numero_identidad, b.direccion_entrega, b.distrito, b.ubigeo, a.codigo_moneda, d.abreviado AS mon, d.moneda, " &
+        "b.persona, b.persona AS nombre_cliente, b.nombre_comercial, b.numero_identidad, b.direccion_entrega, b.distrito, b.ubigeo, b.ubigeo AS codigo_ubigeo, " &
+        "b.departamento AS dpto, b.ciudad AS provincia, a.codigo_banco AS banco, (SELECT MIN(cd.idcredito) FROM credito_documento cd WHERE cd.idtransaccion = a.idtransaccion) AS nro_credito, " &
+        "a.codigo_moneda, d.abreviado AS mon, d.moneda, COALESCE(m.cobrado, 0) AS importe_amortizacion, " &
         "a.tipo_cambio, a.codigo_forpag, f.forma_pago, a.idvendedor, v.vendedor, z.zona, a.iddistribucion, a.idpedido, a.idkardex, a.idvoucher, 0 AS idauditoria_vou, " &
         "0 AS idauditoria_kardex, 0 AS idprovision, a.glosa, a.comentario, a.documento_ref AS referencia, a.numero_unico, a.codigo_estado, e.estado, a.flag_contabilizado, " &
         "a.importe_subtotal, a.importe_impuesto AS importe_igv, a.importe_descuento, a.importe_inafecto, a.importe_icbper, a.importe_total, a.importe_total AS total, " &
@@ -31,14 +33,15 @@ Public Class Documento_Transaccion_BL
         "'N' AS ok FROM cabecera_documento a LEFT JOIN persona b ON b.idpersona = a.idpersona LEFT JOIN documento c ON c.codigo_documento = a.codigo_documento " &
         "LEFT JOIN moneda d ON d.codigo_moneda = a.codigo_moneda LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado LEFT JOIN forma_pago f ON f.codigo_forpag = a.codigo_forpag " &
         "LEFT JOIN vendedor v ON v.codigo_vendedor = a.idvendedor LEFT JOIN zona_comercial z ON z.idzona = v.idzona LEFT JOIN orden_distribucion j ON j.iddistribucion = a.iddistribucion " &
-        "LEFT JOIN (SELECT idtransaccion, SUM(importe) AS cobrado FROM documento_movimiento WHERE codigo_estado <> '05' GROUP BY idtransaccion) m ON m.idtransaccion = a.idtransaccion " &
+        "LEFT JOIN (SELECT y.idtransaccion, SUM(CASE WHEN c2.codigo_moneda = '02' THEN y.importe_me ELSE y.importe_mn END) AS cobrado FROM movimiento_documento y " &
+        "JOIN cabecera_documento c2 ON c2.idtransaccion = y.idtransaccion WHERE y.codigo_estado <> '05' GROUP BY y.idtransaccion) m ON m.idtransaccion = a.idtransaccion " &
         "WHERE a.flag_pos = 'N'"
 
     Private Const Movimientos As String = "SELECT a.idtransaccion, a.movimiento, a.fecha, a.fecha_cobranza, a.codigo_forma_pagoventa, f.forma_pagoventa AS forma_pago, a.codigo_moneda, " &
         "a.importe, a.importe_mn, a.importe_me, a.importe_mn AS importe_soles, a.importe_me AS importe_dolares, a.tipo_cambio, a.importe_retenido, a.codigo_banco, a.cuenta_banco, " &
         "a.numero_cheque, a.banco_cheque, a.flag_cheque, a.glosa, a.documento_referencia, a.documento_referencia AS recibo_cobranza, a.iddistribucion, a.idpedido, a.idliquidacion, " &
         "a.idvoucher, a.idvoucher_cobranza, a.flag_contabilizado, a.idvendedor, a.codigo_estado, a.idauditoria, c.documento, c.idpersona, c.codigo_documento, c.codigo_forpag " &
-        "FROM documento_movimiento a JOIN cabecera_documento c ON c.idtransaccion = a.idtransaccion " &
+        "FROM movimiento_documento a JOIN cabecera_documento c ON c.idtransaccion = a.idtransaccion " &
         "LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = a.codigo_forma_pagoventa WHERE a.codigo_estado <> '05'"
 
     ''' <summary>Wholesale documents of the period (dates unset: all) with their balance; Filtro is given SQL over a (document),
@@ -86,7 +89,7 @@ Public Class Documento_Transaccion_BL
         For Each r As DataRow In Datos.Tabla("SELECT a.*, a.porcentaje_descuento AS porc_descuento, a.importe_descuento AS descuento FROM detalle_documento a WHERE a.idtransaccion = @id ORDER BY a.secuencia", "@id", BE.IdTransaccion).Rows
             BE.Detalles.Add(Datos.Llenar(r, New Documento_Transaccion_BE.DetalleBE))
         Next
-        BE.Movimientos = Datos.Lista(Of Documento_Transaccion_BE.MovimientoBE)("SELECT * FROM documento_movimiento WHERE idtransaccion = @id ORDER BY movimiento", "@id", BE.IdTransaccion)
+        BE.Movimientos = Datos.Lista(Of Documento_Transaccion_BE.MovimientoBE)("SELECT * FROM movimiento_documento WHERE idtransaccion = @id ORDER BY movimiento", "@id", BE.IdTransaccion)
         Return BE
     End Function
 
@@ -136,11 +139,19 @@ Public Class Documento_Transaccion_BL
         Return BE.IdTransaccion
     End Function
 
-    ''' <summary>The same save for the online orders; the notice to the queue (EnviarColaMQ of 008, taken as Object since
-    ''' 008 refers to this project) is sent by the caller's client after the save.</summary>
+    ''' <summary>The same save for the online orders; with EnvioMQ (an EnviarColaMQ of 008, taken as Object since 008 refers to
+    ''' this project) the document is also queued (QUEUE_MQ, as Kardex_BL queues its documents) and marked as sent.</summary>
     Public Shared Function Nuevo_Online(ByVal BE As Documento_Transaccion_BE, ByVal BE_Vou As Voucher_BE, ByVal BE_Kardex As Kardex_BE,
                                         ByVal BEMovimientos As List(Of Documento_Transaccion_BE.MovimientoBE), ByVal Otro As Object, ByVal EnvioMQ As Object) As Integer
-        Return Nuevo(BE, BE_Vou, BE_Kardex, BEMovimientos)
+        Dim id = Nuevo(BE, BE_Vou, BE_Kardex, BEMovimientos)
+        If EnvioMQ IsNot Nothing AndAlso id > 0 Then
+            Dim ds As New DataSet("documento")
+            ds.Tables.Add(Datos.Tabla(Cartera & " AND a.idtransaccion = @id) a", "@id", id)) : ds.Tables(0).TableName = "cabecera"
+            ds.Tables.Add(Listar_Todos_Detalles(id)) : ds.Tables(1).TableName = "detalle"
+            Kardex_BL.Encolar("DOCUMENTO_VENTA", ds.GetXml(), CStr(id))
+            Datos.Ejecutar("UPDATE cabecera_documento SET flag_enviado = 'S' WHERE idtransaccion = @id", "@id", id)
+        End If
+        Return id
     End Function
 
     Public Shared Function Actualiza(ByVal BE As Documento_Transaccion_BE, Optional ByVal BE_Vou As Voucher_BE = Nothing, Optional ByVal BE_Kardex As Kardex_BE = Nothing,
@@ -152,8 +163,9 @@ Public Class Documento_Transaccion_BL
                 "codigo_forpag = @Codigo_ForPag, porcentaje_impuesto = @Porc_Impuesto, importe_subtotal = @Importe_SubTotal, importe_impuesto = @Importe_IGV, " &
                 "importe_descuento = @Importe_Descuento, importe_inafecto = @Importe_Inafecto, importe_total = @Importe_Total, idvendedor = @IdVendedor, glosa = @Glosa, " &
                 "comentario = @Comentario, documento_ref = @Documento_Referencia, iddistribucion = @IdDistribucion, idauditoria = @IdAuditoria WHERE idtransaccion = @IdTransaccion", Datos.DeBE(BE))
+            Servir(l, BE.IdTransaccion, -1)
             l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)
-            If BEMovimientos IsNot Nothing Then l.Ejecutar("DELETE FROM documento_movimiento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)
+            If BEMovimientos IsNot Nothing Then l.Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)
             Lineas(l, BE, BEMovimientos)
             l.Confirmar()
             Return n > 0
@@ -166,9 +178,13 @@ Public Class Documento_Transaccion_BL
             For Each d In BE.Detalles
                 s += 1
                 l.Ejecutar("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, cantidad_regalo, precio_unitario, porcentaje_descuento, " &
-                    "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto) VALUES (@id, @s, @Codigo_Producto, @Producto, @Cantidad, @Cantidad_Regalo, " &
-                    "@Precio_Unitario, @Porc_Descuento, @Descuento, @Importe_SubTotal, @Importe_Impuesto, @Importe_Total, COALESCE(@Flag_Inafecto, 'N'))", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
+                    "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto, idpedido) VALUES (@id, @s, @Codigo_Producto, @Producto, @Cantidad, @Cantidad_Regalo, " &
+                    "@Precio_Unitario, @Porc_Descuento, @Descuento, @Importe_SubTotal, @Importe_Impuesto, @Importe_Total, COALESCE(@Flag_Inafecto, 'N'), @idpedido)", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
             Next
+            ' The order's lines invoiced are served: the document points at its order.
+            Servir(l, BE.IdTransaccion, 1)
+            l.Ejecutar("UPDATE cabecera_documento SET idpedido = (SELECT MAX(idpedido) FROM detalle_documento WHERE idtransaccion = @id) WHERE idtransaccion = @id AND " &
+                       "EXISTS (SELECT 1 FROM detalle_documento WHERE idtransaccion = @id AND idpedido <> 0)", "@id", BE.IdTransaccion)
         End If
         Dim movs = If(BEMovimientos, BE.Movimientos)
         If movs IsNot Nothing Then
@@ -179,13 +195,20 @@ Public Class Documento_Transaccion_BL
         End If
     End Sub
 
+    ''' <summary>Adds (Signo 1) or takes back (-1) the document's quantities to the served quantities of the order lines it invoices.</summary>
+    Private Shared Sub Servir(ByVal l As Datos.Lote, ByVal IdTransaccion As Integer, ByVal Signo As Integer)
+        l.Ejecutar("UPDATE pedido_detalle SET cantidad_atendida = cantidad_atendida + @signo * x.cantidad FROM (SELECT idpedido, codigo_producto, SUM(cantidad) AS cantidad " &
+                   "FROM detalle_documento WHERE idtransaccion = @id AND idpedido <> 0 GROUP BY idpedido, codigo_producto) x WHERE pedido_detalle.idpedido = x.idpedido " &
+                   "AND pedido_detalle.codigo_producto = x.codigo_producto", "@id", IdTransaccion, "@signo", Signo)
+    End Sub
+
     Private Shared Sub GrabarMovimiento(ByVal l As Datos.Lote, ByVal m As Documento_Transaccion_BE.MovimientoBE)
-        l.Ejecutar("INSERT INTO documento_movimiento (idtransaccion, movimiento, fecha, fecha_cobranza, codigo_forma_pagoventa, codigo_moneda, importe, importe_mn, importe_me, " &
-            "tipo_cambio, importe_retenido, codigo_banco, cuenta_banco, glosa, documento_referencia, iddistribucion, idpedido, idliquidacion, flag_contabilizado, codigo_estado, idauditoria) " &
+        l.Ejecutar("INSERT INTO movimiento_documento (idtransaccion, movimiento, fecha, fecha_cobranza, codigo_forma_pagoventa, codigo_moneda, importe, importe_mn, importe_me, " &
+            "tipo_cambio, importe_retenido, codigo_banco, cuenta_banco, numero_cheque, banco_cheque, glosa, documento_referencia, iddistribucion, idliquidacion, idfinanciamiento, flag_contabilizado, codigo_estado, idauditoria) " &
             "SELECT @id, COALESCE(MAX(movimiento), 0) + 1, COALESCE(@fecha, CURRENT_TIMESTAMP), COALESCE(CAST(@fc AS timestamp), @fecha, CURRENT_TIMESTAMP), @codigo_forma_pagoventa, " &
-            "@codigo_moneda, @importe, @importe_mn, @importe_me, @tipo_cambio, @importe_retenido, @codigo_banco, @cuenta_banco, @glosa, @documento_referencia, @iddistribucion, @idpedido, " &
-            "@idliquidacion, 'N', COALESCE(@codigo_estado, '01'), @idauditoria FROM documento_movimiento WHERE idtransaccion = @id",
-            Datos.DeBE(m, "@id", m.idtransaccion, "@fc", If(IsDate(m.fecha_cobranza), CDate(m.fecha_cobranza), Nothing), "@iddistribucion", m.iddistribucion))
+            "@codigo_moneda, @importe, COALESCE(NULLIF(@importe_mn, 0), @importe), COALESCE(NULLIF(@importe_me, 0), @importe), @tipo_cambio, @importe_retenido, @codigo_banco, @cuenta_banco, @numero_cheque, @banco_cheque, @glosa, @documento_referencia, @iddistribucion, " &
+            "@idliquidacion, @idfinanciamiento, 'N', COALESCE(@codigo_estado, '01'), @idauditoria FROM movimiento_documento WHERE idtransaccion = @id",
+            Datos.DeBE(m, "@id", m.idtransaccion, "@fc", If(IsDate(m.fecha_cobranza), CDate(m.fecha_cobranza), Nothing)))
     End Sub
 
     ''' <summary>Records the collections given (route liquidation): each on its document.</summary>
@@ -200,12 +223,12 @@ Public Class Documento_Transaccion_BL
     End Function
 
     Public Shared Function EliminaMovimiento(ByVal IdTransaccion As Object, ByVal Movimiento As Object) As Boolean
-        Return Datos.Ejecutar("UPDATE documento_movimiento SET codigo_estado = '05' WHERE idtransaccion = @id AND movimiento = @m",
+        Return Datos.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idtransaccion = @id AND movimiento = @m",
                               "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0)))) > 0
     End Function
 
     Public Shared Function Contar_Registro_Movimientos(ByVal Movimiento As Object, ByVal IdTransaccion As Object) As Integer
-        Return CInt(Datos.Escalar("SELECT COUNT(*) FROM documento_movimiento WHERE idtransaccion = @id AND codigo_estado <> '05' AND (@m = 0 OR movimiento = @m)",
+        Return CInt(Datos.Escalar("SELECT COUNT(*) FROM movimiento_documento WHERE idtransaccion = @id AND codigo_estado <> '05' AND (@m = 0 OR movimiento = @m)",
                                   "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0)))))
     End Function
 
@@ -216,9 +239,10 @@ Public Class Documento_Transaccion_BL
         If Contar_Registro_Movimientos(0, id) > 0 AndAlso CInt(Val(If(Opcion, 0))) = 0 Then Return False
         Using l As New Datos.Lote()
             Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULACION", CStr(If(Motivo, "")))
+            If CStr(l.Escalar("SELECT codigo_estado FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)) <> "05" Then Servir(l, id, -1)
             l.Ejecutar("UPDATE cabecera_documento SET codigo_estado = '05', motivo_anulacion = @m, idauditoria = @aud WHERE idtransaccion = @id",
                        "@m", CStr(If(Motivo, "")), "@aud", aud, "@id", id)
-            l.Ejecutar("UPDATE documento_movimiento SET codigo_estado = '05' WHERE idtransaccion = @id", "@id", id)
+            l.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idtransaccion = @id", "@id", id)
             If CInt(Val(If(IdKardex, 0))) > 0 Then l.Ejecutar("UPDATE kardex SET codigo_estado = '05' WHERE idkardex = @k", "@k", CInt(Val(IdKardex)))
             l.Confirmar()
         End Using
@@ -230,8 +254,9 @@ Public Class Documento_Transaccion_BL
         Dim id = CInt(Val(If(IdTransaccion, 0)))
         If Contar_Registro_Movimientos(0, id) > 0 Then Return False
         Using l As New Datos.Lote()
+            If CStr(l.Escalar("SELECT codigo_estado FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)) <> "05" Then Servir(l, id, -1)
             l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", id)
-            l.Ejecutar("DELETE FROM documento_movimiento WHERE idtransaccion = @id", "@id", id)
+            l.Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion = @id", "@id", id)
             If CInt(Val(If(IdKardex, 0))) > 0 Then
                 l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", CInt(Val(IdKardex)))
                 l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", CInt(Val(IdKardex)))
@@ -247,7 +272,7 @@ Public Class Documento_Transaccion_BL
     End Sub
 
     Public Shared Sub actualizaVoucherCobranza(ByVal IdTransaccion As Object, ByVal Secuencia As Object, ByVal IdVoucher As Object, ByVal Fecha As Object)
-        Datos.Ejecutar("UPDATE documento_movimiento SET idvoucher_cobranza = @v, flag_contabilizado = 'S' WHERE idtransaccion = @id AND (movimiento = @s OR @s = 0)",
+        Datos.Ejecutar("UPDATE movimiento_documento SET idvoucher_cobranza = @v, flag_contabilizado = 'S' WHERE idtransaccion = @id AND (movimiento = @s OR @s = 0)",
                        "@v", CInt(Val(If(IdVoucher, 0))), "@id", CInt(Val(If(IdTransaccion, 0))), "@s", CInt(Val(If(Secuencia, 0))))
     End Sub
 
@@ -257,7 +282,7 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>True when the collection was already accounted for.</summary>
     Public Shared Function ObtenerFecha(ByVal IdTransaccion As Object, ByVal Fecha_Cobranza As Object, ByVal Movimiento As Object) As Boolean
-        Return CInt(Datos.Escalar("SELECT COUNT(*) FROM documento_movimiento WHERE idtransaccion = @id AND movimiento = @m AND flag_contabilizado = 'S'",
+        Return CInt(Datos.Escalar("SELECT COUNT(*) FROM movimiento_documento WHERE idtransaccion = @id AND movimiento = @m AND flag_contabilizado = 'S'",
                                   "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0))))) > 0
     End Function
 
@@ -268,7 +293,7 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>The amount for which the credit note was used as payment of other documents; "" when never used.</summary>
     Public Shared Function Verificar_Documento_en_Movimiento_documento(ByVal IdTransaccion As Object) As String
-        Dim v = Datos.Escalar("SELECT SUM(importe) FROM documento_movimiento WHERE idtransaccion_notacredito = @id AND codigo_estado <> '05'", "@id", CInt(Val(If(IdTransaccion, 0))))
+        Dim v = Datos.Escalar("SELECT SUM(importe) FROM movimiento_documento WHERE idtransaccion_notacredito = @id AND codigo_estado <> '05'", "@id", CInt(Val(If(IdTransaccion, 0))))
         Return If(v Is Nothing, "", CStr(v))
     End Function
 
@@ -284,14 +309,14 @@ Public Class Documento_Transaccion_BL
     Private Shared Function EstadoCuenta(ByVal Quien As String, ByVal Id As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.idtransaccion, a.documento, a.fecha_documento, a.persona, a.vendedor, a.forma_pago, a.importe_total, a.estado, a.saldo, mv.fecha_cobranza, " &
             "mv.importe AS importe_acuenta, mv.documento_referencia AS recibo_cobranza FROM (" & Cartera & " AND " & Quien & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
-            Datos.Filtro(Filtro) & ") a LEFT JOIN documento_movimiento mv ON mv.idtransaccion = a.idtransaccion AND mv.codigo_estado <> '05' ORDER BY a.fecha_documento, a.idtransaccion, mv.movimiento",
+            Datos.Filtro(Filtro) & ") a) a LEFT JOIN movimiento_documento mv ON mv.idtransaccion = a.idtransaccion AND mv.codigo_estado <> '05' ORDER BY a.fecha_documento, a.idtransaccion, mv.movimiento",
             "@id", CInt(Val(If(Id, 0))), "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
     ''' <summary>Sales collected by the seller in the period and the commission they earn (vendedor.porc_comision).</summary>
     Public Shared Function ComisionesPorVendedorPorFechas(ByVal IdVendedor As Object, ByVal FechaIni As Date, ByVal FechaFin As Date) As DataTable
         Return Datos.Tabla("SELECT c.idvendedor, v.vendedor, c.documento, c.fecha_documento, p.persona, mv.fecha, mv.importe, v.porc_comision, " &
-            "ROUND(mv.importe * v.porc_comision / 100, 2) AS comision FROM documento_movimiento mv JOIN cabecera_documento c ON c.idtransaccion = mv.idtransaccion " &
+            "ROUND(mv.importe * v.porc_comision / 100, 2) AS comision FROM movimiento_documento mv JOIN cabecera_documento c ON c.idtransaccion = mv.idtransaccion " &
             "JOIN vendedor v ON v.codigo_vendedor = c.idvendedor LEFT JOIN persona p ON p.idpersona = c.idpersona WHERE mv.codigo_estado <> '05' AND (@v = 0 OR c.idvendedor = @v) " &
             "AND CAST(mv.fecha AS date) BETWEEN @ini AND @fin ORDER BY v.vendedor, mv.fecha", "@v", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni.Date, "@fin", FechaFin.Date)
     End Function
@@ -300,7 +325,7 @@ Public Class Documento_Transaccion_BL
     Public Shared Function recordPorClientesPorFechas(ByVal IdVendedor As Object, ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
         Return Datos.Tabla("SELECT a.idpersona, a.persona, a.numero_identidad, COUNT(*) AS documentos, SUM(a.importe_total) AS importe_total, SUM(a.importe_acuenta) AS importe_acuenta, " &
             "SUM(a.saldo) AS saldo FROM (" & Cartera & " AND a.codigo_estado <> '05' AND (@v = 0 OR a.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
-            ") a GROUP BY a.idpersona, a.persona, a.numero_identidad ORDER BY SUM(a.importe_total) DESC", "@v", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni, "@fin", FechaFin)
+            ") a) a GROUP BY a.idpersona, a.persona, a.numero_identidad ORDER BY SUM(a.importe_total) DESC", "@v", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
     ''' <summary>The route's sales to liquidate; Filtro is given SQL over a (document) and j (its distribution order).</summary>
@@ -314,17 +339,23 @@ Public Class Documento_Transaccion_BL
     End Function
 
     Public Shared Function VentasFormasPago(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
-        Return Datos.Tabla("SELECT mv.codigo_forma_pagoventa, f.forma_pagoventa, c.codigo_moneda, COUNT(*) AS cantidad, SUM(mv.importe) AS importe FROM documento_movimiento mv " &
+        Return Datos.Tabla("SELECT mv.codigo_forma_pagoventa, f.forma_pagoventa, c.codigo_moneda, COUNT(*) AS cantidad, SUM(mv.importe) AS importe FROM movimiento_documento mv " &
             "JOIN cabecera_documento c ON c.idtransaccion = mv.idtransaccion LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = mv.codigo_forma_pagoventa " &
             "WHERE mv.codigo_estado <> '05' AND CAST(mv.fecha AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) GROUP BY mv.codigo_forma_pagoventa, f.forma_pagoventa, c.codigo_moneda " &
-            "ORDER BY mv.codigo_forma_pagoventa", "@ini", FechaIni, "@fin", FechaFin)
+            "ORDER BY mv.codigo_forma_pagoventa", "@ini", Fecha(FechaIni), "@fin", Fecha(FechaFin))
     End Function
 
     ''' <summary>Documents of customers enrolled in the miles programme (persona with idlead) in the period.</summary>
     Public Shared Function ListaMillasBenefit(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
         Return Datos.Tabla("SELECT a.documento, a.fecha_documento, p.persona, p.numero_identidad, p.idlead, a.importe_total, FLOOR(a.importe_total) AS millas FROM cabecera_documento a " &
             "JOIN persona p ON p.idpersona = a.idpersona WHERE a.codigo_estado <> '05' AND COALESCE(p.idlead, '') <> '' " &
-            "AND CAST(a.fecha_documento AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) ORDER BY a.fecha_documento", "@ini", FechaIni, "@fin", FechaFin)
+            "AND CAST(a.fecha_documento AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) ORDER BY a.fecha_documento", "@ini", Fecha(FechaIni), "@fin", Fecha(FechaFin))
+    End Function
+
+    ''' <summary>A date given as a date or as the text of a date box (day first, as the screens show it).</summary>
+    Private Shared Function Fecha(ByVal v As Object) As Object
+        If TypeOf v Is String AndAlso CStr(v) <> "" Then Return Date.Parse(CStr(v), New Globalization.CultureInfo("es-PE"))
+        Return v
     End Function
 
     ''' <summary>The product whose customer sku (sku_cliente) or own code is the one given.</summary>
@@ -366,7 +397,7 @@ Public Class Documento_Transaccion_BL
 
     Public Shared Function actualizaRetencionEcuador(ByVal BE As Retencion_BE, ByVal Lista As List(Of Documento_Transaccion_BE.MovimientoBE)) As Boolean
         Datos.Ejecutar("DELETE FROM retencion WHERE idtransaccion = @Idtransaccion", Datos.DeBE(BE))
-        Datos.Ejecutar("UPDATE documento_movimiento SET codigo_estado = '05' WHERE idtransaccion = @Idtransaccion AND importe_retenido <> 0", Datos.DeBE(BE))
+        Datos.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idtransaccion = @Idtransaccion AND importe_retenido <> 0", Datos.DeBE(BE))
         Return guardaRetencionEcuador(BE, Lista)
     End Function
 

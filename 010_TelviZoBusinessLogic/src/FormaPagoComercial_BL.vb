@@ -33,7 +33,7 @@ Public Class FormaPagoComercial_BL
     End Function
 
     Public Function Obtener(ByVal Codigo As Object) As FormaPagoComercial_BE
-        Return Datos.Obtener(Of FormaPagoComercial_BE)(Columnas & " WHERE f.codigo_forma_pagoventa = @c", "@c", CStr(If(Codigo, "")))
+        Return If(Datos.Obtener(Of FormaPagoComercial_BE)(Columnas & " WHERE f.codigo_forma_pagoventa = @c", "@c", CStr(If(Codigo, ""))), New FormaPagoComercial_BE)
     End Function
 
     Public Function Listar_Todos() As DataTable

@@ -62,7 +62,7 @@ Public Class Help_Desk_BL
 
     Private Shared Sub Enviar(ByVal IdMarca As Object)
         Using l As New Datos.Lote()
-            For Each t As DataRow In l.Tabla("SELECT t.iptienda, t.tienda, t.idsucursal, t.codigo_marca FROM hd_tienda t WHERE @m IS NULL OR t.codigo_marca = @m", "@m", IdMarca).Rows
+            For Each t As DataRow In l.Tabla("SELECT t.iptienda, t.tienda, t.idsucursal, t.codigo_marca FROM hd_tienda t WHERE CAST(@m AS int) IS NULL OR t.codigo_marca = @m", "@m", IdMarca).Rows
                 Dim sec = l.Insertar("INSERT INTO torberio_queue.dbo.QUEUE_MQ (queue, fecha, txt, idqueue, estado, IDORDER, tipo, IDMESSAGE, MAQUINA) " &
                                      "VALUES (@q, CURRENT_TIMESTAMP, @t, '2', '09', @ip, 'INFO', @s, @m)", "@q", "info_tienda" & General.PrefijoColas,
                                      "@t", t("tienda") & "|" & t("idsucursal") & "|" & t("codigo_marca"), "@ip", t("iptienda"), "@s", CStr(t("idsucursal")), "@m", Environment.MachineName)

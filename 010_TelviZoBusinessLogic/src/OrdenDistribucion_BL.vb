@@ -166,7 +166,7 @@ Public Class OrdenDistribucion_BL
         "dd.importe_subtotal, dd.importe_impuesto, dd.importe_total, dd.importe_total AS importe_soles, " &
         "CASE WHEN c.codigo_forpag = '001' THEN dd.importe_total ELSE 0 END AS importe_contado, CASE WHEN c.codigo_forpag <> '001' THEN dd.importe_total ELSE 0 END AS importe_credito, " &
         "CASE WHEN dd.precio_unitario = 0 THEN dd.cantidad * COALESCE(pr.precio, 0) ELSE 0 END AS importe_promocion, " &
-        "COALESCE((SELECT SUM(m.importe) FROM documento_movimiento m WHERE m.idtransaccion = c.idtransaccion AND m.iddistribucion = c.iddistribucion AND m.codigo_estado <> '05'), 0) AS importe_cobranza " &
+        "COALESCE((SELECT SUM(m.importe) FROM movimiento_documento m WHERE m.idtransaccion = c.idtransaccion AND m.iddistribucion = c.iddistribucion AND m.codigo_estado <> '05'), 0) AS importe_cobranza " &
         "FROM cabecera_documento c JOIN detalle_documento dd ON dd.idtransaccion = c.idtransaccion LEFT JOIN documento d ON d.codigo_documento = c.codigo_documento " &
         "LEFT JOIN kardex k ON k.idkardex = c.idkardex LEFT JOIN persona p ON p.idpersona = c.idpersona LEFT JOIN forma_pago f ON f.codigo_forpag = c.codigo_forpag " &
         "LEFT JOIN producto pr ON pr.codigo_producto = dd.codigo_producto " &

@@ -119,7 +119,7 @@ Public Class Pedidos_BL
     Public Function traerPedidosEC(ByVal FechaInicio As Date, ByVal FechaFin As Date, ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.idpedido, a.idorder AS ""NUM. PEDIDO WEB"", a.fecha AS ""FECHA"", p.persona AS ""CLIENTE"", p.numero_identidad AS ""NUM. DOC"", " &
             "COALESCE(d.abreviado, 'PED') || '-' || CAST(a.numero_pedido AS varchar(10)) AS ""DOCUMENTO"", al.almacen AS ""ALMACEN"", a.direccion_entrega AS ""DIRECCION_ENTREGA"", " &
-            "p.departamento AS ""DEPARTAMENTO"", p.ubigeo_ciudad AS ""PROVINCIA"", p.distrito AS ""DISTRITO"", a.ubigeo_torbetor AS ""UBIGEO_TORBETOR"", a.importe_total AS ""IMPORTE TOTAL"", " &
+            "p.departamento AS ""DEPARTAMENTO"", p.ciudad AS ""PROVINCIA"", p.distrito AS ""DISTRITO"", a.ubigeo_torbetor AS ""UBIGEO_TORBETOR"", a.importe_total AS ""IMPORTE TOTAL"", " &
             "a.flag_cola AS ""ENVIADO TORBETOR"", a.fecha_envio_aprobacion AS ""FECHA ENVIO TORBETOR"", a.codigo_estado AS ""CODIGO_ESTADO_ENVIO"", a.codigo_estado, a.idauditoria, " &
             "a.idorder AS IDORDER, a.idecommerce AS IDECOMMERCE, a.numero_pedido, a.flag_aprobado, a.idusuario FROM pedido a LEFT JOIN persona p ON p.idpersona = a.idpersona " &
             "LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento " &
@@ -131,7 +131,9 @@ Public Class Pedidos_BL
     End Function
 
     Public Function PedidosECEnviadosTorbetor() As DataTable
-        Return Datos.Tabla(Cabecera & " AND a.idecommerce <> 0 AND a.flag_cola = 'S' ORDER BY a.fecha DESC")
+        Return Datos.Tabla("SELECT a.idpedido, a.idorder AS ""PEDIDO"", a.nom_contacto AS ""NOM CONTACTO"", a.dni_contacto AS ""DNI CONTACTO"", a.email_contacto AS ""EMAIL CONTACTO"", " &
+                           "a.nro_telefono AS ""NRO. TELEFONO"", a.direccion_entrega AS ""DIRECCION ENTREGA"", a.ubigeo_torbetor AS ""UBIGEO TORBETOR"", a.fecha FROM pedido a " &
+                           "WHERE a.idecommerce <> 0 AND a.flag_cola = 'S' AND a.codigo_estado <> '05' ORDER BY a.fecha DESC")
     End Function
 
     Public Function listarTodosTipo() As DataTable
@@ -221,7 +223,7 @@ Public Class Pedidos_BL
 
     Public Function analisisPedido(ByVal FechaInicio As Object, ByVal FechaFin As Object, ByVal Idpersona As Object, ByVal Idzona As Object, ByVal Idpedido_Tipo As Object) As DataTable
         Return Datos.Tabla("SELECT a.idpedido AS IDPEDIDO, a.numero_pedido AS NUMERO_PEDIDO, a.fecha AS FECHA_PEDIDO, p.persona AS PERSONA, p.departamento AS DEPARTAMENTO, " &
-            "p.ubigeo_ciudad AS PROVINCIA, p.distrito AS DISTRITO, v.vendedor AS VENDEDOR, z.zona, t.descripcion AS tipo, e.estado AS ESTADO, f.forma_pago AS FORMA_PAGO, c.canal AS CANAL, " &
+            "p.ciudad AS PROVINCIA, p.distrito AS DISTRITO, v.vendedor AS VENDEDOR, z.zona, t.descripcion AS tipo, e.estado AS ESTADO, f.forma_pago AS FORMA_PAGO, c.canal AS CANAL, " &
             "b.codigo_producto AS CODIGO_PRODUCTO, pr.producto AS PRODUCTO, mk.marca AS MARCA, b.cantidad AS CANTIDAD, b.importe_total AS IMPORTE, b.importe_neto AS IMPORTE_SUBTOTAL, " &
             "(SELECT MAX(cd.documento) FROM cabecera_documento cd WHERE cd.idpedido = a.idpedido) AS NRO_FACTURA, " &
             "(SELECT COUNT(*) FROM cabecera_documento cd WHERE cd.idpedido = a.idpedido) AS CANTIDAD_NRO_FACTURA, 1 AS TPEDIDO " &

@@ -71,21 +71,46 @@ Public Class Producto_BL
             sql = sql.Replace(" FROM producto a ", ", (SELECT SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END) FROM detalle_kardex d " &
                               "JOIN kardex k ON k.idkardex = d.idkardex WHERE d.codigo_producto = a.codigo_producto AND k.codigo_estado <> '05') AS stock_global FROM producto a ")
         End If
+        ' the buyer of its category and the items of its characteristics SUBCATEGORIA, MATERIAL and VIGENCIA
+        Dim items = String.Join(", ", Array.ConvertAll({"SUBCATEGORIA", "MATERIAL", "VIGENCIA"}, Function(c) "(SELECT MAX(i.item) FROM producto_caracteristica x JOIN caracteristica_item i " &
+            "ON i.iditem = x.iditem JOIN caracteristica k ON k.idcaracteristica = x.idcaracteristica WHERE x.codigo_producto = a.codigo_producto AND k.identificador = '" & c & "') AS " & c.ToLower()))
+        sql = sql.Replace(" FROM producto a ", ", (SELECT f.usuario_comprador FROM familia_categoria f WHERE f.idcategoria = a.codigo_categoria) AS comprador, " & items & " FROM producto a ")
         If Val(If(Codigo_Marca, 0)) <> 0 Then sql &= " AND a.codigo_marca = @mar"
         If CStr(If(IdItem, "")) <> "" AndAlso Val(IdItem) <> 0 Then sql &= " AND a.codigo_producto IN (SELECT x.codigo_producto FROM producto_caracteristica x WHERE x.iditem = @item)"
         Return Datos.Tabla(sql & " ORDER BY a.producto", Parametros(Filtro, "@cat", CInt(Val(If(Codigo_Categoria, 0))), "@lin", CInt(Val(If(Codigo_Linea, 0))),
                                                                     "@mar", CInt(Val(If(Codigo_Marca, 0))), "@item", CInt(Val(If(IdItem, 0)))))
     End Function
 
-    ''' <summary>The list with the price of the list/price type given (precio, porc_descuento) for labels and production.</summary>
+    ''' <summary>The products to pick for a movement or an order: of the supplier (its purchase codes or agreements; 0 any), with their stock in the
+    ''' warehouse (stock_fecha, disponible; only those with stock when Flag_Con_Stock is 'S'), last cost there and last purchase price (importe).</summary>
     Public Shared Function Listar_Todos2(ByVal Filtro As Object, ByVal TipoBusqueda As Object, ByVal Codigo_Categoria As Object, ByVal Codigo_Linea As Object,
-                                         ByVal FiltroGeneral As Object, ByVal IdLista As Object, ByVal IdPrecio As Object, ByVal IdAlmacen As Object) As DataTable
-        Return TraerProductosConPrecios(Filtro, TipoBusqueda, Codigo_Categoria, Codigo_Linea, FiltroGeneral, IdLista, IdPrecio, IdAlmacen)
+                                         ByVal FiltroGeneral As Object, ByVal IdProveedor As Object, ByVal IdAlmacen As Object, ByVal Flag_Con_Stock As Object) As DataTable
+        Const Kardex As String = "FROM detalle_kardex d JOIN kardex k ON k.idkardex = d.idkardex WHERE d.codigo_producto = a.codigo_producto AND k.codigo_estado <> '05' AND (@alm = 0 OR k.idalmacen = @alm)"
+        Dim sql = "SELECT x.*, x.stock_fecha AS disponible FROM (" & Lista.Replace("a.precio, ", "").Replace(" FROM producto a ", ", FALSE AS ok, 0.0 AS cantidad, 0.0 AS porc_descuento, " &
+            "0 AS idmaquinaria, COALESCE((SELECT SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END) " & Kardex & "), 0) AS stock_fecha, " &
+            "(SELECT MAX(d.costo_movimiento) " & Kardex & " AND d.idkardex = (SELECT MAX(d2.idkardex) FROM detalle_kardex d2 WHERE d2.codigo_producto = a.codigo_producto)) AS costo_movimiento, " &
+            "COALESCE((SELECT MAX(c.precio_compra) FROM producto_compra c WHERE c.codigo_producto = a.codigo_producto AND (@prov = 0 OR c.idpersona = @prov)), 0) AS importe, " &
+            "(SELECT MAX(m.abreviado) FROM producto_compra c JOIN moneda m ON m.codigo_moneda = c.codigo_moneda_compra WHERE c.codigo_producto = a.codigo_producto) AS moneda_abreviado, " &
+            "CASE WHEN EXISTS (SELECT 1 FROM acuerdo_proveedor_detalle ad JOIN acuerdo_proveedor ap ON ap.idacuerdo = ad.idacuerdo WHERE ad.codigo_producto = a.codigo_producto " &
+            "AND ap.codigo_estado <> '05' AND (@prov = 0 OR ap.idproveedor = @prov)) THEN 'S' ELSE 'N' END AS flag_acuerdo FROM producto a ") &
+            Busqueda(TipoBusqueda, Filtro) & Familia(Codigo_Categoria, Codigo_Linea) & Datos.Filtro(FiltroGeneral) &
+            " AND (@prov = 0 OR a.codigo_producto IN (SELECT c.codigo_producto FROM producto_compra c WHERE c.idpersona = @prov) OR a.codigo_producto IN (SELECT ad.codigo_producto " &
+            "FROM acuerdo_proveedor_detalle ad JOIN acuerdo_proveedor ap ON ap.idacuerdo = ad.idacuerdo WHERE ap.idproveedor = @prov))) x"
+        If CStr(If(Flag_Con_Stock, "N")) = "S" Then sql &= " WHERE x.stock_fecha > 0"
+        Return Datos.Tabla(sql & " ORDER BY x.producto", Parametros(Filtro, "@cat", CInt(Val(If(Codigo_Categoria, 0))), "@lin", CInt(Val(If(Codigo_Linea, 0))),
+                                                                     "@prov", CInt(Val(If(IdProveedor, 0))), "@alm", CInt(Val(If(IdAlmacen, 0)))))
     End Function
 
+    ''' <summary>The active products to ask for in a purchase request (ok, cantidad, importe to fill), with the accounts of their family
+    ''' (sub-line, else line, else category) and, for a supplier (IdPersona; 0 any), only those it sells.</summary>
     Public Shared Function Listar_Todos3(ByVal Filtro As Object, ByVal TipoBusqueda As Object, ByVal Codigo_Categoria As Object, ByVal Codigo_Linea As Object,
                                          ByVal FiltroGeneral As Object, ByVal IdPersona As Object) As DataTable
-        Dim sql = Lista & " AND a.codigo_estado = '01'" & Busqueda(TipoBusqueda, Filtro) & Familia(Codigo_Categoria, Codigo_Linea) & Datos.Filtro(FiltroGeneral)
+        Dim cuentas = String.Join(", ", Array.ConvertAll({"cuenta_activo", "cuenta_gasto", "cuenta_costo", "cuenta_compra"},
+            Function(c) "COALESCE(NULLIF(s." & c & ", ''), NULLIF(l." & c & ", ''), f." & c & ") AS " & c))
+        Dim sql = Lista.Replace(" FROM producto a ", ", FALSE AS ok, 0.0 AS cantidad, 0.0 AS importe, 0.0 AS stock_fecha, f.usuario_comprador AS comprador, " & cuentas &
+            " FROM producto a LEFT JOIN familia_categoria f ON f.idcategoria = a.codigo_categoria LEFT JOIN familia_linea l ON l.idcategoria = a.codigo_categoria " &
+            "AND l.idlinea = a.codigo_linea LEFT JOIN familia_sublinea s ON s.idcategoria = a.codigo_categoria AND s.idlinea = a.codigo_linea AND s.idsublinea = a.codigo_sublinea ") &
+            " AND a.codigo_estado = '01'" & Busqueda(TipoBusqueda, Filtro) & Familia(Codigo_Categoria, Codigo_Linea) & Datos.Filtro(FiltroGeneral)
         If Val(If(IdPersona, 0)) <> 0 Then sql &= " AND a.codigo_producto IN (SELECT c.codigo_producto FROM producto_compra c WHERE c.idpersona = @per)"
         Return Datos.Tabla(sql & " ORDER BY a.producto", Parametros(Filtro, "@cat", CInt(Val(If(Codigo_Categoria, 0))), "@lin", CInt(Val(If(Codigo_Linea, 0))), "@per", CInt(Val(If(IdPersona, 0)))))
     End Function
@@ -93,12 +118,14 @@ Public Class Producto_BL
     Public Shared Function TraerProductosConPrecios(ByVal Filtro As Object, ByVal TipoBusqueda As Object, ByVal Codigo_Categoria As Object, ByVal Codigo_Linea As Object,
                                                     ByVal FiltroGeneral As Object, ByVal IdLista As Object, ByVal IdPrecio As Object, ByVal IdAlmacen As Object) As DataTable
         Dim sql = "SELECT x.*, COALESCE(d.precio, x.precio) AS precio_venta, COALESCE(d.precio, x.precio) AS importe, COALESCE(d.porc_descuento, 0) AS porc_descuento, " &
-            "m.abreviado AS moneda_abreviado, l.codigo_moneda, 0 AS cantidad, FALSE AS ok FROM (" & Lista & Busqueda(TipoBusqueda, Filtro) & Familia(Codigo_Categoria, Codigo_Linea) &
+            "m.abreviado AS moneda_abreviado, l.codigo_moneda, 0 AS cantidad, FALSE AS ok, COALESCE((SELECT SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -dk.cantidad ELSE dk.cantidad END) " &
+            "FROM detalle_kardex dk JOIN kardex k ON k.idkardex = dk.idkardex WHERE dk.codigo_producto = x.codigo_producto AND k.codigo_estado <> '05' AND (@alm = 0 OR k.idalmacen = @alm)), 0) AS stock_fecha " &
+            "FROM (" & Lista & Busqueda(TipoBusqueda, Filtro) & Familia(Codigo_Categoria, Codigo_Linea) &
             Datos.Filtro(FiltroGeneral) & ") x LEFT JOIN lista_precio_detalle d ON d.codigo_producto = x.codigo_producto AND d.idlista = @lista AND d.idprecio = @precio " &
             "LEFT JOIN lista_precio l ON l.idlista = @lista LEFT JOIN moneda m ON m.codigo_moneda = l.codigo_moneda"
         Dim tipo = CInt(Val(If(Codigo_Categoria, 0)))
         Return Datos.Tabla(sql & " ORDER BY x.producto", Parametros(Filtro, "@cat", tipo, "@lin", CInt(Val(If(Codigo_Linea, 0))), "@lista", CInt(Val(If(IdLista, 0))),
-                                                                     "@precio", CInt(Val(If(IdPrecio, 0)))))
+                                                                     "@precio", CInt(Val(If(IdPrecio, 0))), "@alm", CInt(Val(If(IdAlmacen, 0)))))
     End Function
 
     Public Shared Function Obtener(ByVal Codigo_Producto As Object) As Producto_BE
@@ -183,7 +210,7 @@ Public Class Producto_BL
     End Function
 
     Public Shared Function traerCaracteristiasPorProducto(ByVal Codigo_Producto As Object) As DataTable
-        Return Datos.Tabla("SELECT x.codigo_producto, x.idcaracteristica, c.caracteristica, x.iditem, i.item, c.flag_planificacion FROM producto_caracteristica x " &
+        Return Datos.Tabla("SELECT x.codigo_producto, x.idcaracteristica, c.caracteristica, c.identificador, x.iditem, i.item, c.flag_planificacion FROM producto_caracteristica x " &
                            "JOIN caracteristica c ON c.idcaracteristica = x.idcaracteristica LEFT JOIN caracteristica_item i ON i.iditem = x.iditem " &
                            "WHERE x.codigo_producto = @c ORDER BY x.idcaracteristica", "@c", CStr(If(Codigo_Producto, "")))
     End Function
@@ -284,8 +311,8 @@ Public Class Producto_BL
             If String.IsNullOrEmpty(h.Codigo_hijo) OrElse CInt(l.Escalar("SELECT COUNT(*) FROM producto WHERE codigo_producto = @h", "@h", h.Codigo_hijo)) > 0 Then Continue For
             l.Ejecutar("INSERT INTO producto (" & Columnas.Replace("codigo_producto, producto, ", "").Replace("codigo_padre, ", "") & ", codigo_producto, producto, codigo_padre, color, talla) SELECT " &
                        Columnas.Replace("codigo_producto, producto, ", "").Replace("codigo_padre, ", "") & ", @h, COALESCE(@d, producto), codigo_producto, @color, " &
-                       "(SELECT i.item FROM caracteristica_item i WHERE i.iditem = @talla) FROM producto WHERE codigo_producto = @c",
-                       "@h", h.Codigo_hijo, "@d", h.Descripcion, "@color", h.Color, "@talla", h.Iditem_talla, "@c", BE.Codigo_Producto)
+                       "COALESCE(@tallas, (SELECT i.item FROM caracteristica_item i WHERE i.iditem = @talla)) FROM producto WHERE codigo_producto = @c",
+                       "@h", h.Codigo_hijo, "@d", h.Descripcion, "@color", If(h.Color, h.Colores), "@tallas", h.Tallas, "@talla", h.Iditem_talla, "@c", BE.Codigo_Producto)
             l.Ejecutar(Nombres, "@Codigo_Producto", h.Codigo_hijo)
             l.Ejecutar("INSERT INTO producto_caracteristica (codigo_producto, idcaracteristica, iditem) SELECT @h, i.idcaracteristica, i.iditem FROM caracteristica_item i " &
                        "WHERE i.iditem IN (@talla, @color)", "@h", h.Codigo_hijo, "@talla", h.Iditem_talla, "@color", h.Iditem_color)

@@ -7,7 +7,7 @@ Public Class ReposicionesLocal_BL
         "a.curva_maxima, a.lead_time, a.rol_pedido, a.rol_despacho, a.cubicaje, a.metros_cuadrados, a.direccion, a.direccion_entrega, a.ubigeo, a.forma_venta, a.comprador, " &
         "a.supervisor, CAST(NULL AS varchar(50)) AS listaprecio, a.ubigeo AS ubicacions, a.codigo_estado, a.idauditoria FROM reposicion_local a " &
         "LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN empresa e ON e.idempresa = a.idempresa LEFT JOIN m_sucursales s ON s.idsucursal = a.idsucursal " &
-        "LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN reposicion_canal c ON c.idcanal = a.idcanal) a WHERE 1 = 1"
+        "LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN canal c ON c.idcanal = a.idcanal) a WHERE 1 = 1"
 
     Public Shared Function Listar_Todos(ByVal Filtro As String) As DataTable
         Return Datos.Tabla(Consulta & Datos.Filtro(Filtro) & " ORDER BY a.prioridad, a.local")

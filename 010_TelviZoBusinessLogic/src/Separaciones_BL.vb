@@ -84,8 +84,8 @@ Public Class Separaciones_BL
     End Function
 
     Public Function traerSeparacionPoriD(ByVal IdSeparacion As Object) As Separaciones_BE
-        Return Datos.Obtener(Of Separaciones_BE)("SELECT idseparacion, fecha, idempresa, idalmacen, responsable, glosa, codigo_estado, idauditoria FROM separaciones WHERE idseparacion = @id",
-                                                 "@id", CInt(Val(If(IdSeparacion, 0))))
+        Return If(Datos.Obtener(Of Separaciones_BE)("SELECT idseparacion, fecha, idempresa, idalmacen, responsable, glosa, codigo_estado, idauditoria FROM separaciones WHERE idseparacion = @id",
+                                                 "@id", CInt(Val(If(IdSeparacion, 0)))), New Separaciones_BE)
     End Function
 
     Public Function traerDetalleSeparacionesPorID(ByVal IdSeparacion As Object) As DataTable

@@ -21,8 +21,8 @@ Public Class TipoTarjeta_BL
     End Function
 
     Public Function traerTarjetaPoriD(ByVal IdTipoTarjeta As Object) As TarjetaTipo_BE
-        Return Datos.Obtener(Of TarjetaTipo_BE)("SELECT idtipotarjeta, nombre, color, importe, porc_descuento, flag_dscto_primera_compra, idpuntos, codigo_estado, idauditoria " &
-                                                "FROM tarjeta_tipo WHERE idtipotarjeta = @id", "@id", CInt(Val(If(IdTipoTarjeta, 0))))
+        Return If(Datos.Obtener(Of TarjetaTipo_BE)("SELECT idtipotarjeta, nombre, color, importe, porc_descuento, flag_dscto_primera_compra, idpuntos, codigo_estado, idauditoria " &
+                                                "FROM tarjeta_tipo WHERE idtipotarjeta = @id", "@id", CInt(Val(If(IdTipoTarjeta, 0)))), New TarjetaTipo_BE)
     End Function
 
     Public Function traerTarejtas() As DataTable

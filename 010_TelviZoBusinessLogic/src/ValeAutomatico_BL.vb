@@ -50,7 +50,7 @@ Public Class ValeAutomatico_BL
     End Function
 
     Public Function traerPorID(ByVal IdValeAuto As Object) As ValeAutomatico_BE
-        Return Datos.Obtener(Of ValeAutomatico_BE)(Columnas & " WHERE v.idvaleauto = @id", "@id", CInt(Val(If(IdValeAuto, 0))))
+        Return If(Datos.Obtener(Of ValeAutomatico_BE)(Columnas & " WHERE v.idvaleauto = @id", "@id", CInt(Val(If(IdValeAuto, 0)))), New ValeAutomatico_BE)
     End Function
 
     ''' <summary>All the rules; the arguments (the screen passes Nothing) filter from a start date and by state when set.</summary>

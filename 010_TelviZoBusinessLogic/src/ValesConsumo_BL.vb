@@ -4,8 +4,9 @@ Public Class ValesConsumo_BL
 
     Private Const Columnas As String = "SELECT v.idvale, v.numero_vale, v.idpersona, v.acreedor, v.importe, v.idmotivo, m.motivo, v.codigo_moneda, v.codigo_estado, e.estado, " &
         "v.flag_aplicado, v.fecha_emision, v.fecha_caducidad, v.idtransaccion, v.flag_automatico, v.idpromocion_cruzada, v.porc_vale, v.idtransaccion_aplicacion, " &
-        "v.tienda_aplicacion, v.documento_aplicacion, v.importe_aplicado, v.fecha_aplicacion, v.idauditoria FROM vales_consumo v " &
-        "LEFT JOIN vales_motivo m ON m.idmotivo = v.idmotivo LEFT JOIN estado e ON e.codigo_estado = v.codigo_estado"
+        "v.tienda_aplicacion, v.tienda_aplicacion AS sucursal_aplicacion, v.documento_aplicacion, v.importe_aplicado, v.fecha_aplicacion, v.acreedor AS persona, " &
+        "r.documento AS documento_referencia, v.idauditoria FROM vales_consumo v LEFT JOIN vales_motivo m ON m.idmotivo = v.idmotivo " &
+        "LEFT JOIN estado e ON e.codigo_estado = v.codigo_estado LEFT JOIN cabecera_documento r ON r.idtransaccion = v.idtransaccion"
 
     ''' <summary>Issues the voucher(s) of BE (cantidad_vales, at least one); True when issued.</summary>
     Public Shared Function nuevo(ByVal BE As ValesConsumo_BE) As Boolean
@@ -35,20 +36,20 @@ Public Class ValesConsumo_BL
     End Function
 
     Public Function traerPorID(ByVal IdVale As Object) As ValesConsumo_BE
-        Return Datos.Obtener(Of ValesConsumo_BE)(Columnas & " WHERE v.idvale = @id", "@id", CInt(Val(If(IdVale, 0))))
+        Return If(Datos.Obtener(Of ValesConsumo_BE)(Columnas & " WHERE v.idvale = @id", "@id", CInt(Val(If(IdVale, 0)))), New ValesConsumo_BE)
     End Function
 
     ''' <summary>The voucher by its number that meets the given SQL filter and is still valid today; Nothing when none.</summary>
     Public Function buscarCupon(ByVal Numero As Object, ByVal Filtro As Object) As ValesConsumo_BE
-        Return Datos.Obtener(Of ValesConsumo_BE)(Columnas & " WHERE v.numero_vale = @n AND v.codigo_estado = '01' AND (v.fecha_caducidad IS NULL OR v.fecha_caducidad >= @hoy)" &
-                                                 Datos.Filtro(Filtro), "@n", CStr(If(Numero, "")).Trim(), "@hoy", Today)
+        Return If(Datos.Obtener(Of ValesConsumo_BE)(Columnas & " WHERE v.numero_vale = @n AND v.codigo_estado = '01' AND (v.fecha_caducidad IS NULL OR v.fecha_caducidad >= @hoy)" &
+                                                 Datos.Filtro(Filtro), "@n", CStr(If(Numero, "")).Trim(), "@hoy", Today), New ValesConsumo_BE)
     End Function
 
     ''' <summary>The customer's valid voucher by its number (IdPersona 0: anyone's), meeting the given SQL filter; Nothing when none.</summary>
     Public Function traerPorNumero(ByVal Numero As Object, ByVal IdPersona As Object, ByVal Filtro As Object) As ValesConsumo_BE
-        Return Datos.Obtener(Of ValesConsumo_BE)(Columnas & " WHERE v.numero_vale = @n AND v.codigo_estado = '01' AND (@p = 0 OR v.idpersona = @p) " &
+        Return If(Datos.Obtener(Of ValesConsumo_BE)(Columnas & " WHERE v.numero_vale = @n AND v.codigo_estado = '01' AND (@p = 0 OR v.idpersona = @p) " &
                                                  "AND (v.fecha_caducidad IS NULL OR v.fecha_caducidad >= @hoy)" & Datos.Filtro(Filtro),
-                                                 "@n", CStr(If(Numero, "")).Trim(), "@p", CInt(Val(If(IdPersona, 0))), "@hoy", Today)
+                                                 "@n", CStr(If(Numero, "")).Trim(), "@p", CInt(Val(If(IdPersona, 0))), "@hoy", Today), New ValesConsumo_BE)
     End Function
 
     ''' <summary>Vouchers issued between the dates (by issue date); Filtro is given SQL over alias v.</summary>

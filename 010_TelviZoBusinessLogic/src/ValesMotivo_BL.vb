@@ -25,7 +25,7 @@ Public Class ValesMotivo_BL
     End Function
 
     Public Function traerPorID(ByVal IdMotivo As Object) As ValesMotivo_BE
-        Return Datos.Obtener(Of ValesMotivo_BE)("SELECT idmotivo, motivo, codigo_estado, idauditoria FROM vales_motivo WHERE idmotivo = @id", "@id", CInt(Val(If(IdMotivo, 0))))
+        Return If(Datos.Obtener(Of ValesMotivo_BE)("SELECT idmotivo, motivo, codigo_estado, idauditoria FROM vales_motivo WHERE idmotivo = @id", "@id", CInt(Val(If(IdMotivo, 0)))), New ValesMotivo_BE)
     End Function
 
     ''' <summary>All reasons; the two arguments (the screen passes Nothing) filter by state and by given SQL text when set.</summary>

@@ -410,30 +410,44 @@ sealed class Session
         Retrying(cmd, () => ReadResults(cmd, caseMap, w, rpc, curCmd));
     }
 
-    /// <summary>Runs a statement; when PostgreSQL cannot settle the type of an untyped text
-    /// parameter used in two places (42P08), gives it one (a whole number as int, else text) and
-    /// runs it again, inside a savepoint when a transaction is open.</summary>
+    /// <summary>Runs a statement, and runs it again (inside a savepoint when a transaction is open)
+    /// when PostgreSQL cannot settle the type of an untyped parameter (42P08/42P18: it gets one, a
+    /// whole number as int, else text), or rejects a date as 'dd/mm/yyyy' (22008/22007: read day
+    /// first then, as under SQL Server's Spanish language).</summary>
     void Retrying(NpgsqlCommand cmd, Action run)
     {
-        bool guard = tx != null && cmd.Parameters.Any(p => p.NpgsqlDbType == NpgsqlDbType.Unknown && p.Value is string);
-        for (int attempt = 0; ; attempt++)
+        bool guard = tx != null, dmy = false;
+        try
         {
-            try
+            for (int attempt = 0; ; attempt++)
             {
-                if (guard) Run("SAVEPOINT standin_stmt");
-                run();
-                if (guard) Run("RELEASE SAVEPOINT standin_stmt");
-                return;
+                try
+                {
+                    if (guard) Run("SAVEPOINT standin_stmt");
+                    run();
+                    if (guard) Run("RELEASE SAVEPOINT standin_stmt");
+                    return;
+                }
+                catch (PostgresException e) when (e.SqlState is "42P08" or "42P18" && attempt < cmd.Parameters.Count
+                    && System.Text.RegularExpressions.Regex.Match(e.MessageText, @"\$(\d+)") is { Success: true } m
+                    && int.Parse(m.Groups[1].Value) - 1 is int k && k < cmd.Parameters.Count && cmd.Parameters[k].NpgsqlDbType == NpgsqlDbType.Unknown)
+                {
+                    if (guard) Run("ROLLBACK TO SAVEPOINT standin_stmt");
+                    var p = cmd.Parameters[k];
+                    if (p.Value is string text && int.TryParse(text, out int n) && n.ToString() == text) { p.NpgsqlDbType = NpgsqlDbType.Integer; p.Value = n; }
+                    else p.NpgsqlDbType = NpgsqlDbType.Text;
+                }
+                catch (PostgresException e) when (e.SqlState is "22008" or "22007" && !dmy)
+                {
+                    if (guard) Run("ROLLBACK TO SAVEPOINT standin_stmt");
+                    Run("SET DateStyle = 'ISO, DMY'");
+                    dmy = true;
+                }
             }
-            catch (PostgresException e) when (e.SqlState == "42P08" && attempt < cmd.Parameters.Count
-                && System.Text.RegularExpressions.Regex.Match(e.MessageText, @"\$(\d+)") is { Success: true } m
-                && int.Parse(m.Groups[1].Value) - 1 is int k && k < cmd.Parameters.Count && cmd.Parameters[k].Value is string text)
-            {
-                if (guard) Run("ROLLBACK TO SAVEPOINT standin_stmt");
-                var p = cmd.Parameters[k];
-                if (int.TryParse(text, out int n) && n.ToString() == text) { p.NpgsqlDbType = NpgsqlDbType.Integer; p.Value = n; }
-                else p.NpgsqlDbType = NpgsqlDbType.Text;
-            }
+        }
+        finally
+        {
+            if (dmy) try { Run("SET DateStyle = 'ISO, MDY'"); } catch { }
         }
     }
 

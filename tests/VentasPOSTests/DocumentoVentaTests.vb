@@ -8,8 +8,11 @@ Public Class DocumentoVentaTests
     <Fact>
     Public Sub Venta_rapida_se_numera_y_se_lista_con_sus_formas_de_pago()
         Dim BE = Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 50), Venta.Pago("002", "01", 68))
-        Dim id = DocumentoVenta_BL.NuevoComercial(BE, New Kardex_BE, New Movimiento_Cuenta_Banco_BE)
+        Dim caja As New Movimiento_Cuenta_Banco_BE With {.Codigo_Banco = "01", .Cuenta_Banco = "0001", .Ingreso_Egreso = "I", .Codigo_Moneda = "01", .Importe = 50,
+                                                         .Descripcion = "INGRESO DE DINERO POR VENTA", .Automatico = "S"}
+        Dim id = DocumentoVenta_BL.NuevoComercial(BE, New Kardex_BE, caja)
         Assert.True(id > 0)
+        Assert.Equal(id, Movimiento_Cuenta_Banco_BL.Obtener_Cabecera("01", "0001", caja.Movimiento).Codigo_Transaccion)
         Dim leido = DocumentoVenta_BL.ObtenerCabecera(id, "")
         Assert.StartsWith("B001-", leido.Documento)
         Assert.Equal(118D, leido.Importe_Total)

@@ -17,7 +17,7 @@ Public Class ValesGiftCardTests
         pago.idvale = leido.idvale
         Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(20, Today, "0001", pago), Nothing, Nothing)
         Assert.Equal(id, BL.traerPorIDTransaccion(id).Rows(0)("idtransaccion_aplicacion"))
-        Assert.Null(BL.traerPorNumero(vale.numero_vale, 3, "flag_aplicado='N' and flag_automatico='N'"))
+        Assert.Equal(0, BL.traerPorNumero(vale.numero_vale, 3, "flag_aplicado='N' and flag_automatico='N'").idvale)
         Assert.ThrowsAny(Of Exception)(Function() DocumentoVenta_BL.NuevoComercial(Venta.Nueva(20, Today, "0001", pago), Nothing, Nothing))
     End Sub
 

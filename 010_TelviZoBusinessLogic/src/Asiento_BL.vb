@@ -1,0 +1,52 @@
+''' <summary>Builds the vouchers of documents whose lines are given as tables (not saved here: the caller records them with its document).</summary>
+Public Class Asiento_BL
+
+    ''' <summary>The voucher of an exchange of documents for bills of exchange (letras por cobrar), in the book codigo_libro_letra_x_cobrar:
+    ''' each letter (TB_Cuota) is charged (D) to LETRAS POR COBRAR of its currency, each exchanged document (TB_Det: cuenta, dh, importe ...)
+    ''' is cleared on its own account and side.</summary>
+    Public Shared Function Asiento_Documento_Letra_x_Cobrar(ByVal BE As Credito_BE, ByVal TB_Det As DataTable, ByVal TB_Cuota As DataTable) As Voucher_BE
+        Dim tc = If(BE.Tipo_Cambio = 0, 1D, BE.Tipo_Cambio)
+        Dim Vou As New Voucher_BE With {.IdVoucher = BE.IdVoucher, .Codigo_Libro = ConfigurationManager.AppSettings("codigo_libro_letra_x_cobrar"), .Fecha = BE.Fecha,
+            .Anio = BE.Fecha.Year, .Mes = BE.Fecha.Month, .Glosa = BE.Glosa, .Tipo_Cambio = tc, .Codigo_Moneda = BE.Codigo_Moneda, .Moneda = If(BE.Codigo_Moneda = "01", "S", "$"),
+            .Flag_Automatico = "S", .Flag_Asiento_LetraXCobrar = "S", .IdAuditoria = 0, .Detalles = New List(Of Voucher_BE.DetalleBE)}
+        If TB_Cuota IsNot Nothing Then
+            For Each r As DataRow In TB_Cuota.Rows
+                Dim moneda = CStr(Valor(r, "codigo_moneda", BE.Codigo_Moneda))
+                Dim d = Linea(Vou, moneda, CDec(Valor(r, "importe_total", Valor(r, "importe", 0))), "D", tc)
+                d.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica(If(moneda = "01", "LETRAS POR COBRAR MN", "LETRAS POR COBRAR ME"), BE.Fecha.Year)
+                d.Codigo_Documento = CStr(Valor(r, "codigo_documento", "")) : d.Documento = CStr(Valor(r, "documento", ""))
+                d.Fecha_Vencimiento = CDate(Valor(r, "fecha_vencimiento", BE.Fecha))
+                d.IdPersona = BE.IdPersona : d.Tipo_Persona = BE.Tipo_Persona
+            Next
+        End If
+        If TB_Det IsNot Nothing Then
+            For Each r As DataRow In TB_Det.Rows
+                If r.RowState = DataRowState.Deleted Then Continue For
+                Dim moneda = CStr(Valor(r, "codigo_moneda", BE.Codigo_Moneda))
+                Dim d = Linea(Vou, moneda, Math.Abs(CDec(Valor(r, "importe", 0))), CStr(Valor(r, "dh", "H")), CDec(Valor(r, "tipo_cambio", tc)))
+                d.Cuenta = CStr(Valor(r, "cuenta", "")).Trim()
+                d.Codigo_Documento = CStr(Valor(r, "codigo_documento", "")) : d.Documento = CStr(Valor(r, "documento", ""))
+                d.Centro_Costo = CStr(Valor(r, "centro_costo", "")) : d.Partida = CStr(Valor(r, "partida", ""))
+                d.Codigo_Concepto = CInt(Valor(r, "codigo_concepto", 0)) : d.IdAnexo = CInt(Valor(r, "idanexo", 0))
+                d.IdPersona = CInt(Valor(r, "idpersona", BE.IdPersona)) : d.Tipo_Persona = CInt(Valor(r, "tipo_persona", BE.Tipo_Persona))
+                If CStr(Valor(r, "glosa", "")) <> "" Then d.Glosa = CStr(r("glosa"))
+            Next
+        End If
+        Return Vou
+    End Function
+
+    Private Shared Function Linea(ByVal Vou As Voucher_BE, ByVal Moneda As String, ByVal Importe As Decimal, ByVal DH As String, ByVal tc As Decimal) As Voucher_BE.DetalleBE
+        If tc = 0 Then tc = 1
+        Dim d As New Voucher_BE.DetalleBE With {.Secuencia = Vou.Detalles.Count + 1, .DH = DH, .Glosa = Vou.Glosa, .Fecha = Vou.Fecha, .Codigo_Moneda = Moneda,
+            .Moneda = If(Moneda = "01", "S", "$"), .Tipo_Cambio = tc, .Flag_Inafecto = "S", .Flag_Afecto = "N", .Analitico = "",
+            .Importe_Soles = Math.Round(If(Moneda = "01", Importe, Importe * tc), 2), .Importe_Dolares = Math.Round(If(Moneda = "01", Importe / tc, Importe), 2)}
+        Vou.Detalles.Add(d)
+        Return d
+    End Function
+
+    Private Shared Function Valor(ByVal r As DataRow, ByVal Columna As String, ByVal PorDefecto As Object) As Object
+        If Not r.Table.Columns.Contains(Columna) OrElse IsDBNull(r(Columna)) Then Return PorDefecto
+        Return r(Columna)
+    End Function
+
+End Class

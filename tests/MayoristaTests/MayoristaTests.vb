@@ -1,0 +1,117 @@
+''' <summary>Wholesale jobs through the calls their screens make: orders and their approval, invoicing to credit and the
+''' receivables, distribution orders and their dispatch, loans of assets, the liquidation of a route.</summary>
+Public Class MayoristaTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    ''' <summary>A one-line credit invoice to customer 3 (as the invoicing screens fill it), on the distribution order given.</summary>
+    Private Shared Function Factura(Optional ByVal IdDistribucion As Integer = 0, Optional ByVal IdPedido As Integer = 0) As Integer
+        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
+            .IdPersona = 3, .Codigo_Moneda = "01", .Codigo_ForPag = "003", .Porc_Impuesto = 18, .Importe_SubTotal = 100, .Importe_IGV = 18, .Importe_Total = 118,
+            .IdDistribucion = IdDistribucion, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {
+            .Codigo_Producto = "1000100001", .Cantidad = 2, .Precio_Unitario = 59, .Importe_SubTotal = 100, .Importe_Impuesto = 18, .Importe_Total = 118, .idpedido = IdPedido}})}
+        Dim id = Documento_Transaccion_BL.Nuevo(BE, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Assert.True(id > 0)
+        Return id
+    End Function
+
+    Private Shared Function Cobro(ByVal IdTransaccion As Integer, ByVal Importe As Decimal, Optional ByVal IdDistribucion As Integer = 0) As Documento_Transaccion_BE.MovimientoBE
+        Return New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = IdTransaccion, .fecha = Now, .codigo_forma_pagoventa = "001", .codigo_moneda = "01",
+                                                               .importe = Importe, .importe_mn = Importe, .iddistribucion = IdDistribucion}
+    End Function
+
+    ''' <summary>An order of 2 units for customer 3, as the orders screen records it.</summary>
+    Private Shared Function Pedido() As Pedidos_BE
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 3, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IMPORTE_NETO = 100, .IMPORTE_IMPUESTO = 18, .IMPORTE_TOTAL = 118,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118}})}
+        Assert.True(New Pedidos_BL().nuevo(BE))
+        Return BE
+    End Function
+
+    <Fact>
+    Public Sub Pedido_se_registra_se_envia_a_aprobar_se_aprueba_y_se_anula()
+        Dim BL As New Pedidos_BL, BE = Pedido()
+        Dim filtro = "a.idpedido = " & BE.IDPEDIDO
+        Assert.Equal(2D, CDec(BL.traerPedidos(Today, Today, filtro).Rows(0)("cantidad")))
+        BL.envioAprobacion(BE.IDPEDIDO, "APROBADOR")
+        Dim bandeja = BL.pedidosPorAprobarPorUsuario("APROBADOR").Select("idpedido = " & BE.IDPEDIDO)
+        Assert.Equal("29", bandeja(0)("codigo_estado"))
+        Assert.True(BL.aprobarPedido(BE.IDPEDIDO, bandeja(0)("idauditoria")))
+        Assert.False(BL.aprobarPedido(BE.IDPEDIDO, 0))
+        Assert.Equal("S", BL.traerPedidoPorId(BE.IDPEDIDO).FLAG_APROBADO)
+        BL.Anula(BE.IDPEDIDO, 0)
+        Assert.Equal("05", BL.traerPedidoPorId(BE.IDPEDIDO).CODIGO_ESTADO)
+        Assert.Equal(1, BL.traerDetallePorId(BE.IDPEDIDO).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Factura_del_pedido_queda_por_cobrar_hasta_su_cobranza()
+        Dim P As New Pedidos_BL, ped = Pedido()
+        Dim id = Factura(IdPedido:=ped.IDPEDIDO)
+        Assert.Equal(2D, CDec(P.traerDetallePorId(ped.IDPEDIDO).Rows(0)("cantidad_atendida")))
+        Assert.Equal("N", P.ValidacionPedidos(ped.IDPEDIDO).Rows(0)("FLAG_ENVIADO"))
+        Dim filtro = "a.idtransaccion = " & id
+        Assert.Equal(118D, CDec(Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, filtro, Nothing, False, True, False, True, False).Rows(0)("saldo")))
+        Assert.True(Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE)({Cobro(id, 18)})))
+        Assert.Equal(100D, CDec(Documento_Transaccion_BL.Listar_Todos_Cabecera(Today, Today, filtro).Rows(0)("saldo")))
+        ' A document with collections can be neither annulled nor deleted.
+        Assert.False(Documento_Transaccion_BL.Anula(id, 0, "", 0, 0, 0, 0, 0, ""))
+        Assert.False(Documento_Transaccion_BL.Elimina(id, 0, 0))
+        Assert.True(Documento_Transaccion_BL.EliminaMovimiento(id, 1))
+        Assert.Equal(0, Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, filtro, Nothing, False, False, False, True, False).Select("saldo = 0").Length)
+        Assert.True(Documento_Transaccion_BL.Anula(id, 0, "", 0, 0, 0, 0, 0, "PRUEBA"))
+        Assert.Equal("05", Documento_Transaccion_BL.Obtener_Cabecera(id).Codigo_Estado)
+        Assert.Equal(0D, CDec(P.traerDetallePorId(ped.IDPEDIDO).Rows(0)("cantidad_atendida")))
+    End Sub
+
+    <Fact>
+    Public Sub Orden_de_distribucion_se_planea_y_se_despacha()
+        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 1, .Idzona = 1, .Observacion = "RUTA PRUEBA"})
+        Assert.False(OrdenDistribucion_BL.aprobacionLogisticaOD(od))
+        Assert.True(OrdenDistribucion_BL.activarOD(od))
+        Dim guia As New Kardex_BE With {.IdAlmacen = 2, .IdMovimiento = 2, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .IdPersona = 3,
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 5}})}
+        Dim idk = Kardex_BL.Nuevo(guia, Nothing, Nothing, Nothing, Nothing)
+        Dim antes = New DespachoDistribucion_BL().Llenar11(Today, Today)
+        Assert.True(OrdenDistribucion_BL.actualizaKardexConNuevaOD(0, od, idk, "N"))
+        Assert.Equal(idk, CInt(OrdenDistribucion_BL.obtenerDetalle(od).Rows(0)("idkardex")))
+        Assert.True(OrdenDistribucion_BL.aprobacionLogisticaOD(od))
+        Assert.Equal(antes + 5D, New DespachoDistribucion_BL().Llenar11(Today, Today))
+        Assert.False(OrdenDistribucion_BL.anular(od, 0))
+    End Sub
+
+    <Fact>
+    Public Sub Comodato_presta_un_activo_en_la_ruta()
+        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 1})
+        Dim be As New Comodato_BE With {.Codigo_documento = "001", .Serie = 1, .Idpersona = 3, .Idvendedor = 1, .IdOrdenDistribucion = od, .Fecha_emision = Today,
+            .Detalles = New List(Of Comodato_BE.detalleBE)({New Comodato_BE.detalleBE With {.codigo_producto = "1000100002", .Cantidad = 3, .Codigo_unimed = "UND"}})}
+        Dim id = Comodato_BL.nuevo(be)
+        Assert.Equal(od, Comodato_BL.traerCabeceraPorID(id).IdOrdenDistribucion)
+        Assert.Equal(3D, CDec(Comodato_BL.liquidacionComodato(od).Rows(0)("cantidad")))
+        Assert.True(Comodato_BL.anular(id, 0))
+        Assert.Equal(0, Comodato_BL.liquidacionComodato(od).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Liquidacion_de_la_ruta_cobra_sus_ventas_y_la_cierra()
+        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 1})
+        OrdenDistribucion_BL.activarOD(od)
+        Dim id = Factura(od)
+        Dim ventas = Documento_Transaccion_BL.liquidacionVentas("a.codigo_estado not in ('05') and a.codigo_forpag='003' and j.iddistribucion=" & od)
+        Assert.Equal(118D, CDec(ventas.Rows(0)("saldo")))
+        Assert.True(Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE)({Cobro(id, 118, od)})))
+        Assert.Equal(118D, CDec(Documento_Transaccion_BL.ListaTodosMovimientosPorOD(od).Rows(0)("importe")))
+        Dim BE = OrdenDistribucion_BL.obtenerCabecera(od)
+        BE.Total_efectivo = 118 : BE.Caja = "CAJA 1" : BE.Fecha_liquidacion = Today
+        Assert.True(OrdenDistribucion_BL.actualizaCajaActualizaBanco(BE, Nothing, Nothing, Nothing))
+        Assert.Equal(118D, CDec(OrdenDistribucion_BL.traerODLiquidacionCaja(Today, Today, "a.iddistribucion = " & od).Rows(0)("total_efectivo")))
+        ' Treasury closes only what logistics dispatched.
+        Assert.False(OrdenDistribucion_BL.aprobacionTesoreriaOD(od, Nothing))
+        OrdenDistribucion_BL.aprobacionLogisticaOD(od)
+        Assert.True(OrdenDistribucion_BL.aprobacionTesoreriaOD(od, Nothing))
+        Assert.Equal("10", OrdenDistribucion_BL.listaCabecerasPorFecha(Today, Today, 1).Select("iddistribucion = " & od)(0)("codigo_estado"))
+    End Sub
+
+End Class

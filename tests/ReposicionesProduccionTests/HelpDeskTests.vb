@@ -1,0 +1,32 @@
+''' <summary>A store's help desk ticket: opened, accepted, finished by the technician, then no further step.</summary>
+Public Class HelpDeskTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    Private Shared Function Fila(ByVal Ticket As Integer) As DataRow
+        Return IncidenteTicket_BL.Listar_IncidenteTicket_POS(Today, Today).Select("TICKET = " & Ticket)(0)
+    End Function
+
+    <Fact>
+    Public Sub Ticket_se_abre_sigue_y_cierra()
+        Dim tipo = Incidentes_BL.Obtener(1)
+        Dim ticket = IncidenteTicket_BL.Nuevo(tipo.IdIncidentes, 0, "SOPORTE", "La impresora no imprime")
+        Dim abierto = Fila(ticket)
+        Assert.Equal("01", abierto("TIPO_ESTADO"))
+        Assert.Equal(CDate(abierto("FECHA_EMISION")).AddDays(tipo.Dias_estimados).Date, CDate(abierto("FECHA_ESTIMADA_FIN")).Date)
+
+        Assert.True(IncidenteTicket_BL.Atender(ticket, "Se revisa el cable"))
+        Assert.Equal("Se revisa el cable", Fila(ticket)("DESCRIPCION_ACEPTACION_SOLIC"))
+        Assert.True(IncidenteTicket_BL.Atender(ticket, "Cable cambiado"))
+        Dim cerrado = Fila(ticket)
+        Assert.Equal("12", cerrado("TIPO_ESTADO"))
+        Assert.False(IsDBNull(cerrado("FECHA_FIN_TECNICO")))
+        Assert.False(IncidenteTicket_BL.Atender(ticket, "otra vez"))
+
+        Assert.True(IncidenteTicket_BL.Eliminar(ticket))
+        Assert.Empty(IncidenteTicket_BL.Listar_IncidenteTicket(Today, Today).Select("TICKET = " & ticket))
+    End Sub
+
+End Class
