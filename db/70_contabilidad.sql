@@ -205,7 +205,7 @@ INSERT INTO mb_demo.cuenta_automatica (idcuentaauto, cuenta_automatica) SELECT r
     ('FACTURAS POR PAGAR MN'), ('FACTURAS POR PAGAR ME'), ('FACTURAS POR PAGAR AL EXTERIOR'), ('HONORARIOS POR PAGAR MN'), ('HONORARIOS POR PAGAR ME'),
     ('RETENCION IGV MN'), ('RETENCION IGV ME'), ('LETRAS POR PAGAR MN'), ('LETRAS POR PAGAR ME'), ('COBRANZA ANTICIPADA MN'), ('VENTA DE MERCADERIA'),
     ('VENTAS BRUTAS'), ('DSCTO REBAJAS Y BONIFICACIONES CONCEDIDAS'), ('REMESAS EN TRANSITO MN'), ('REMESAS EN TRANSITO ME'), ('IMPUESTO CUARTA CATEGORIA'),
-    ('DETRACCIONES POR PAGAR'), ('VENTA DE GIFT CARD MN'), ('VENTA DE GIFT CARD ME')) AS a(n)
+    ('DETRACCIONES POR PAGAR'), ('VENTA DE GIFT CARD MN'), ('VENTA DE GIFT CARD ME'), ('LETRAS POR COBRAR MN'), ('LETRAS POR COBRAR ME')) AS a(n)
     WHERE NOT EXISTS (SELECT 1 FROM mb_demo.cuenta_automatica);
 SELECT setval(pg_get_serial_sequence('mb_demo.cuenta_automatica', 'idcuentaauto'), (SELECT MAX(idcuentaauto) FROM mb_demo.cuenta_automatica));
 INSERT INTO mb_demo.cuenta_automatica_detalle (idcuentaauto, idplancontable, cuenta)

@@ -4,6 +4,8 @@
 ''' </summary>
 Public Class DescuentosPreferenciales_BE
 
+    Public Property idpersona As Integer
+    Public Property codigo_estado As String
     Public Property flag_por_tienda As String
     Public Property porc_descuento As Decimal
     Public Property marcas As List(Of MarcasBE)

@@ -72,6 +72,7 @@ Public Class DocumentoVenta_BE
     Public Class ValesConsumidosBE
 
         Public Property idvale As Integer
+        Public Property numero_vale As String
         Public Property valesaplicados As Decimal
 
     End Class

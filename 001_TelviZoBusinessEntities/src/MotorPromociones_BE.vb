@@ -23,8 +23,13 @@ Public Class MotorPromociones_BE
     Public Property CANTIDAD_MINIMA_UNIDADES As Integer
     Public Property ONOMASTICO_CANTIDAD_ITEMS_MAXIMO As Integer
     Public Property CODIGO_PRODUCTO As String
+    Public Property FECHA_INICIO As Date
     Public Property FECHA_FIN As Date
     Public Property flag_inafecto As String
+    Public Property flag_pago_puntos As String
+    ''' <summary>Tickets del cliente con la promocion (Cantidad) y su maximo (MaxCantidad, 0 sin limite).</summary>
+    Public Property Cantidad As Integer
+    Public Property MaxCantidad As Integer
 
     Public Property PARAMETROS As New ParametrosBE
     Public Property CATEGORIASLINEAS As New List(Of MotorPromocionesCategoriasLineas_BE)
@@ -73,6 +78,8 @@ Public Class MotorPromociones_BE
         Public Property IDCARACTERISTICA As Integer
         Public Property NOMBRE_CARACTERISTICA As String
         Public Property IDLISTAITEMS As Integer
+        Public Property IDVALORCARACTERISTICA As String
+        Public Property IDLINEA As Integer
     End Class
 
 End Class

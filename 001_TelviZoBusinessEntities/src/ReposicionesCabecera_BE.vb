@@ -12,6 +12,7 @@ Public Class ReposicionesCabecera_BE
     Public Property Usuario_Maquina As String
     Public Property Fecha_Creacion As Date
     Public Property IdLocal As Integer
+    Public Property Local As String
     Public Property IdTipo As Integer
     Public Property IdEmpresa As Integer
     Public Property Glosa As String

@@ -8,7 +8,7 @@ Imports TelviZo.BusinessLogic
 ''' Start of the program: takes the credential from the settings, loads the states and the user's
 ''' accesses, and runs the main window.
 ''' </summary>
-Public Module Inicio
+Public Module Arranque
     <STAThread>
     Public Sub Main()
         Application.EnableVisualStyles()

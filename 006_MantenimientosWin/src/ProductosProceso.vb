@@ -1,3 +1,4 @@
+Imports Mantenimientos.Win.Util
 Imports TelviZo.BusinessLogic
 Imports TelviZo.BusinessEntities
 Imports DevExpress.XtraGrid

@@ -41,7 +41,7 @@ Partial Public Class Tran_Documento_Venta_Edit
                 ' Any Tag other than 1 returns False before Glosa_SUNAT, CodigoTipoNota or
                 ' isFacturaElectronica are set.
                 If f.Tag = 1 Then
-                    strMotivoAnulacion = f.pi
+                    strMotivoAnulacion = f.MotivoAnulacion
                     BE.Glosa_SUNAT = strMotivoAnulacion
                     BE.CodigoTipoNota = f.CodigoTipoNota
                 Else

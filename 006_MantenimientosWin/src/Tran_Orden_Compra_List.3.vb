@@ -140,7 +140,7 @@ Partial Public Class Tran_Orden_Compra_List
             ' the load started.
             Me.fechaIni = Me.deFechaInicio.EditValue
             Me.fechaFin = Me.deFechaFin.EditValue
-            Me.BarEditItem1.Visibility = Enumerados.Visibilidad.MostrarEspera
+            Me.BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             ' These buttons stay disabled until Actualizar_Fin re-enables them. Enabled is
             ' separate from the permission-based Visibility, so hidden buttons stay hidden.
             Me.btnNuevo.Enabled = False
@@ -226,7 +226,7 @@ Partial Public Class Tran_Orden_Compra_List
     End Sub
 
     Public Sub Actualizar_Fin()
-        Me.BarEditItem1.Visibility = Enumerados.Visibilidad.Ocultar
+        Me.BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         Me.btnNuevo.Enabled = True
         Me.btnEditar.Enabled = True
         Me.btnAnular.Enabled = True

@@ -131,7 +131,7 @@ Partial Public Class VentaRapidaRetail
                         ' The customer compared here is cliente_param. The "Descuento Global"
                         ' section below matches Aux_Codigo instead.
                         If iMotor.PARAMETROS.FLAG_DNI = "S" AndAlso existeDescuento = True Then
-                            If Not iMotor.DNI.Any(Function(x) x.IDPERSONA = cliente_param.IdPersona) Then
+                            If Not iMotor.DNI.Any(Function(x) x.IDPERSONA = Aux_Codigo) Then
                                 existeDescuento = False
                             End If
 

@@ -232,7 +232,7 @@ Partial Public Class VentaRapidaRetail
     ''' Btn True switches the search panel to mode Tipo_Btn (1 product, 2 seller, 3 customer, 4
     ''' staff) and unchecks the other buttons. Btn False restores product mode.
     ''' </summary>
-    Public Sub Validar_Panel_Producto(ByVal Btn As Boolean, ByVal Tipo_Btn As Integer)
+    Public Sub Validar_Panel_Producto(ByVal Btn As Boolean, Optional ByVal Tipo_Btn As Integer = 0)
         If Btn = True Then
             If Tipo_Btn = 1 Then
                 'Producto

@@ -28,7 +28,7 @@ Partial Public Class VentaRapidaRetail
     ''' DocumentoVenta_BL.NuevoComercial, then prints and clears the form. With Flag_Doc_Manual, the
     ''' date and number come from Fecha_DocManual and Documento_Manual.
     ''' </summary>
-    Public Sub Grabar_Documento_Venta(Flag_Doc_Manual As Boolean)
+    Public Sub Grabar_Documento_Venta(Optional Flag_Doc_Manual As Boolean = True)
 
         Dim bOk_Ticket As Boolean = False
 

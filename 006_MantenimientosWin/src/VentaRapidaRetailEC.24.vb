@@ -315,7 +315,7 @@ Partial Public Class VentaRapidaRetailEC
                     btnEliminarCupon.Visibility = BarItemVisibility.Never
 
                     Dim vale_serie As Boolean = False
-                    vale_serie = validar_usuario()
+                    validar_usuario()
 
                     lblCupon.Text = ""
                     lblCupon.Visible = False
@@ -484,7 +484,7 @@ Partial Public Class VentaRapidaRetailEC
 
             btnEliminarCupon.Visibility = BarItemVisibility.Never
 
-            Dim cupon As Boolean = validar_usuario()
+            validar_usuario()
 
             lblCupon.Text = ""
             lblCupon.Visible = False

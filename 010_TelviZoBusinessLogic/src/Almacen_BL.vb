@@ -176,4 +176,50 @@ Public Class Almacen_BL
         Next
     End Sub
 
+#Region "Lock screen (BloqueoAlmacenes): the warehouse by its id, also given as idpartida"
+
+    ''' <summary>The warehouses with their lock; Desde/Hasta (Nothing: all) bound fecha_bloqueo.</summary>
+    Public Shared Function traerTodos(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idalmacen AS idpartida, a.idalmacen, a.almacen AS documento, a.almacen, a.abreviado, a.flag_bloqueo, a.fecha_bloqueo, a.codigo_estado AS CODIGO_ESTADO, " &
+                           "a.idauditoria AS IDAUDITORIA FROM almacen a WHERE (CAST(@d AS timestamp) IS NULL OR a.fecha_bloqueo >= @d) AND (CAST(@h AS timestamp) IS NULL OR a.fecha_bloqueo < @h) " &
+                           "ORDER BY a.almacen", "@d", Desde, "@h", If(Hasta Is Nothing OrElse IsDBNull(Hasta), Nothing, CObj(CDate(Hasta).Date.AddDays(1))))
+    End Function
+
+    Public Shared Function traerPorId(ByVal IdAlmacen As Object) As Almacen_BE
+        Return Obtener(IdAlmacen)
+    End Function
+
+    Public Shared Function nuevo(ByVal BE As Almacen_BE) As Boolean
+        Return Nuevo(BE, "", "", Nothing, Nothing, Nothing)
+    End Function
+
+    ''' <summary>Saves the lock of the warehouse (flag_bloqueo, fecha_bloqueo, state), leaving its relations as they are.</summary>
+    Public Shared Function actualizar(ByVal BE As Almacen_BE) As Boolean
+        BE.IdAuditoria = Datos.Auditar(BE.IdAuditoria, "MODIFICACION")
+        Return Datos.Ejecutar("UPDATE almacen SET flag_bloqueo = COALESCE(@Flag_Bloqueo, flag_bloqueo), fecha_bloqueo = @fecha_bloqueo, codigo_estado = COALESCE(@Codigo_Estado, codigo_estado), " &
+                              "idauditoria = @IdAuditoria WHERE idalmacen = @IdAlmacen", Datos.DeBE(BE)) > 0
+    End Function
+
+    ''' <summary>Deactivates the warehouse (state 02, the screen's unchecked state).</summary>
+    Public Shared Function Anula(ByVal IdAlmacen As Object, ByVal IdAuditoria As Object) As Boolean
+        Dim aud = Datos.Auditar(Kardex_BL.Id(IdAuditoria), "ANULACION")
+        Return Datos.Ejecutar("UPDATE almacen SET codigo_estado = '02', idauditoria = @aud WHERE idalmacen = @a AND codigo_estado <> '02'", "@a", Kardex_BL.Id(IdAlmacen), "@aud", aud) > 0
+    End Function
+
+    ''' <summary>Deletes the warehouse and its relations; not when it has documents (kardex).</summary>
+    Public Shared Function eliminar(ByVal IdAlmacen As Object) As Boolean
+        Dim a = Kardex_BL.Id(IdAlmacen)
+        Using l As New Datos.Lote()
+            If Kardex_BL.Id(l.Escalar("SELECT COUNT(*) FROM kardex WHERE idalmacen = @a", "@a", a)) > 0 Then Return False
+            For Each t In {"almacen_proyecto", "almacen_frente", "almacen_categoria", "almacen_movimiento_almacen", "almacen_usuario", "almacen_empresa", "almacen_cola"}
+                l.Ejecutar("DELETE FROM " & t & " WHERE idalmacen = @a", "@a", a)
+            Next
+            Dim n = l.Ejecutar("DELETE FROM almacen WHERE idalmacen = @a", "@a", a)
+            l.Confirmar()
+            Return n > 0
+        End Using
+    End Function
+
+#End Region
+
 End Class

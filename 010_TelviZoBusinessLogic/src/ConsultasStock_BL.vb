@@ -156,7 +156,7 @@ Public Class ConsultasStock_BL
 
     ''' <summary>Stock crossings with the external system (cruce_saldos) in the dates.</summary>
     Public Shared Function CruceSaldosTorbetor(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
-        Return Datos.Tabla("SELECT c.idcruce, c.fecha, c.idalmacen, al.almacen, c.glosa, c.codigo_estado FROM cruce_saldos c LEFT JOIN almacen al ON al.idalmacen = c.idalmacen " &
+        Return Datos.Tabla("SELECT c.idcruce, c.idcruce AS idpartida, c.fecha, c.idalmacen, al.almacen, c.glosa, c.codigo_estado FROM cruce_saldos c LEFT JOIN almacen al ON al.idalmacen = c.idalmacen " &
                            "WHERE c.fecha >= @d AND c.fecha < @h ORDER BY c.fecha DESC", "@d", Kardex_BL.Fecha(Desde, Desde0).Date, "@h", Kardex_BL.Fecha(Hasta, Today).Date.AddDays(1))
     End Function
 
@@ -250,5 +250,21 @@ Public Class ConsultasStock_BL
         Dim a = Kardex_BL.Id(Anio)
         Kardex_Producto_Recalculo(Codigo_Producto, IdAlmacen, New Date(a, 1, 1), New Date(a, 12, 31))
     End Sub
+
+
+    ''' <summary>Annuls a stock reconciliation (cruce_saldos, state 05).</summary>
+    Public Shared Function Anula(ByVal IdCruce As Object, ByVal IdAuditoria As Object) As Boolean
+        Return Datos.Ejecutar("UPDATE cruce_saldos SET codigo_estado = '05' WHERE idcruce = @c AND COALESCE(codigo_estado, '') <> '05'", "@c", Kardex_BL.Id(IdCruce)) > 0
+    End Function
+
+    ''' <summary>Deletes a stock reconciliation with its lines.</summary>
+    Public Shared Function eliminar(ByVal IdCruce As Object) As Boolean
+        Using l As New Datos.Lote()
+            l.Ejecutar("DELETE FROM cruce_saldos_detalle WHERE idcruce = @c", "@c", Kardex_BL.Id(IdCruce))
+            Dim n = l.Ejecutar("DELETE FROM cruce_saldos WHERE idcruce = @c", "@c", Kardex_BL.Id(IdCruce))
+            l.Confirmar()
+            Return n > 0
+        End Using
+    End Function
 
 End Class

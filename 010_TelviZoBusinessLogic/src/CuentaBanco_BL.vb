@@ -19,7 +19,8 @@ Public Class CuentaBanco_BL
     Public Shared Function series(ByVal Codigo_Documento As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.codigo_banco, a.cuenta_banco, a.descripcion, a.idsucursal, @doc AS codigo_documento, COALESCE(d.numero_serie, a.numero_serie) AS numero_serie, " &
             "COALESCE(d.serie, a.serie_documento) AS serie, COALESCE(d.numero_actual, a.numero_actual) AS numero_actual FROM cuenta_banco a " &
-            "LEFT JOIN documento_serie d ON d.codigo_banco = a.codigo_banco AND d.cuenta_banco = a.cuenta_banco AND d.codigo_documento = @doc " &
+            "LEFT JOIN (SELECT codigo_banco AS ds_banco, cuenta_banco AS ds_cuenta, numero_serie, serie, numero_actual FROM documento_serie WHERE codigo_documento = @doc) d " &
+            "ON d.ds_banco = a.codigo_banco AND d.ds_cuenta = a.cuenta_banco " &
             "WHERE a.codigo_estado = '01'" & Datos.Filtro(Filtro) & " ORDER BY a.codigo_banco, a.cuenta_banco", "@doc", CStr(If(Codigo_Documento, "")))
     End Function
 

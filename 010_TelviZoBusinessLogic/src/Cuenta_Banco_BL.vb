@@ -2,10 +2,12 @@
 ''' (cuenta_banco_detalle). CuentaBanco_BL serves the same table to the screens that use that name.</summary>
 Public Class Cuenta_Banco_BL
 
-    Friend Const Consulta As String = "SELECT a.*, b.descripcion AS banco, s.sucursal, m.abreviado AS moneda, " &
-        "a.codigo_banco || '-' || a.cuenta_banco AS indice, b.descripcion || ' - ' || a.cuenta_banco || ' - ' || COALESCE(a.descripcion, '') AS banco_cuenta " &
-        "FROM cuenta_banco a LEFT JOIN caja_banco b ON b.codigo_banco = a.codigo_banco LEFT JOIN m_sucursales s ON s.idsucursal = a.idsucursal " &
-        "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda WHERE "
+    ' The joined names come from subqueries under names of their own, so that the given filters may name a's columns unqualified.
+    Friend Const Consulta As String = "SELECT a.*, b.banco, s.sucursal, m.moneda, a.codigo_banco || '-' || a.cuenta_banco AS indice, " &
+        "b.banco || ' - ' || a.cuenta_banco || ' - ' || COALESCE(a.descripcion, '') AS banco_cuenta FROM cuenta_banco a " &
+        "LEFT JOIN (SELECT codigo_banco AS cb_banco, descripcion AS banco FROM caja_banco) b ON b.cb_banco = a.codigo_banco " &
+        "LEFT JOIN (SELECT idsucursal AS cb_sucursal, sucursal FROM m_sucursales) s ON s.cb_sucursal = a.idsucursal " &
+        "LEFT JOIN (SELECT codigo_moneda AS cb_moneda, abreviado AS moneda FROM moneda) m ON m.cb_moneda = a.codigo_moneda WHERE "
 
     ''' <summary>Active accounts meeting the given SQL filter (a: cuenta_banco), with indice (codigo_banco-cuenta_banco) for the lookups.</summary>
     Public Shared Function Lista_CB(ByVal Filtro As String) As DataTable

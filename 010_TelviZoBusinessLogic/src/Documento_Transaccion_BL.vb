@@ -232,6 +232,16 @@ Public Class Documento_Transaccion_BL
                                   "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0)))))
     End Function
 
+    ''' <summary>The same from a list screen, which gives the id and the audit trail only.</summary>
+    Public Shared Function Anula(ByVal IdTransaccion As Object, ByVal IdAuditoria As Object) As Boolean
+        If CInt(Val(If(IdTransaccion, 0))) = 0 Then Return False
+        Return Anula(IdTransaccion, IdAuditoria, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+    End Function
+
+    Public Shared Function eliminar(ByVal IdTransaccion As Object) As Boolean
+        Return Elimina(IdTransaccion, Nothing, Nothing)
+    End Function
+
     ''' <summary>Annuls the document (and its collections); a document with collections received cannot be annulled.</summary>
     Public Shared Function Anula(ByVal IdTransaccion As Object, ByVal IdAuditoria As Object, ByVal Doc As Object, ByVal IdVoucher As Object, ByVal IdAuditoria_Vou As Object,
                                  ByVal IdKardex As Object, ByVal IdAuditoria_Kardex As Object, ByVal Opcion As Object, ByVal Motivo As Object) As Boolean

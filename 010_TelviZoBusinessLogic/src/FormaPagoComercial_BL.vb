@@ -60,4 +60,9 @@ Public Class FormaPagoComercial_BL
         Return Datos.Tabla(Columnas & " WHERE f.codigo_estado = '01' AND f.flag_cheque = 'S' ORDER BY f.codigo_forma_pagoventa")
     End Function
 
+
+    Public Function traerPorId(ByVal Codigo As Object) As FormaPagoComercial_BE
+        Return Obtener(Codigo)
+    End Function
+
 End Class

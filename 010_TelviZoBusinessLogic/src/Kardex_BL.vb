@@ -207,6 +207,23 @@ Public Class Kardex_BL
         Return Datos.Ejecutar("UPDATE kardex SET codigo_estado = '05', idauditoria = @aud WHERE idkardex = @k AND codigo_estado <> '05'", "@k", Id(IdKardex), "@aud", aud) > 0
     End Function
 
+    ''' <summary>The same from a list screen, which gives the id and the audit trail only.</summary>
+    Public Shared Function Anula(ByVal IdKardex As Object, ByVal IdAuditoria As Object) As Boolean
+        Return Anula(IdKardex, IdAuditoria, Nothing, Nothing, Nothing)
+    End Function
+
+    Public Shared Function nuevo(ByVal BE As Kardex_BE) As Boolean
+        Return Nuevo(BE, Nothing, Nothing, Nothing, Nothing) > 0
+    End Function
+
+    Public Shared Function actualizar(ByVal BE As Kardex_BE) As Boolean
+        Return Actualiza(BE, Nothing, Nothing)
+    End Function
+
+    Public Shared Function eliminar(ByVal IdKardex As Object) As Boolean
+        Return EliminaDocumento(IdKardex)
+    End Function
+
     Public Shared Function EliminaDocumento(ByVal IdKardex As Object) As Boolean
         Using l As New Datos.Lote()
             l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", Id(IdKardex))

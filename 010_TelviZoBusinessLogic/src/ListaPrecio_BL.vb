@@ -131,4 +131,23 @@ Public Class ListaPrecio_BL
         Return r(Columna)
     End Function
 
+
+    ''' <summary>Annuls a price list (state 05).</summary>
+    Public Shared Function Anula(ByVal IdLista As Object, ByVal IdAuditoria As Object) As Boolean
+        Dim aud = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULACION")
+        Return Datos.Ejecutar("UPDATE lista_precio SET codigo_estado = '05', idauditoria = @aud WHERE idlista = @l AND codigo_estado <> '05'", "@l", CInt(Val(If(IdLista, 0))), "@aud", aud) > 0
+    End Function
+
+    ''' <summary>Deletes a price list with its prices and their history.</summary>
+    Public Shared Function eliminar(ByVal IdLista As Object) As Boolean
+        Dim id = CInt(Val(If(IdLista, 0)))
+        Using l As New Datos.Lote()
+            l.Ejecutar("DELETE FROM lista_precio_historial WHERE idlista = @l", "@l", id)
+            l.Ejecutar("DELETE FROM lista_precio_detalle WHERE idlista = @l", "@l", id)
+            Dim n = l.Ejecutar("DELETE FROM lista_precio WHERE idlista = @l", "@l", id)
+            l.Confirmar()
+            Return n > 0
+        End Using
+    End Function
+
 End Class

@@ -16,7 +16,7 @@ Public Class MotorPromociones_BL
         "COALESCE(NULLIF(m.cantidad_pago, 0), t.cantidad_pago, 0) AS CANTIDAD_PAGO, COALESCE(NULLIF(m.cantidad_compra, 0), t.cantidad_compra, 0) AS CANTIDAD_COMPRA, " &
         "COALESCE(NULLIF(m.cantidad_minima_unidades, 0), t.cantidad_minima_unidades, 0) AS CANTIDAD_MINIMA_UNIDADES, " &
         "COALESCE(NULLIF(m.onomastico_cantidad_items_maximo, 0), t.onomastico_cantidad_items_maximo, 0) AS ONOMASTICO_CANTIDAD_ITEMS_MAXIMO, m.codigo_producto AS CODIGO_PRODUCTO, " &
-        "m.flag_inafecto, m.idauditoria AS IDAUDITORIA FROM motor_promocion m LEFT JOIN tipo_promocion t ON t.idtipo_promocion = m.idtipo_promocion"
+        "m.flag_inafecto, m.flag_pago_puntos, m.idauditoria AS IDAUDITORIA FROM motor_promocion m LEFT JOIN tipo_promocion t ON t.idtipo_promocion = m.idtipo_promocion"
 
     ''' <summary>The tickets (sales) of the customer that used the promotion.</summary>
     Private Const Tickets As String = "SELECT COUNT(DISTINCT c.idtransaccion) FROM cabecera_documento c JOIN detalle_documento d ON d.idtransaccion = c.idtransaccion " &
@@ -298,6 +298,7 @@ Public Class MotorPromociones_BL
                                                    "@per", Id(IdPersona))
         For Each BE In l
             BE.ESTADO = BE.CANTIDAD_TICKET_MAXIMO = 0 OrElse BE.CANTIDAD_TICKET < BE.CANTIDAD_TICKET_MAXIMO
+            BE.Cantidad = BE.CANTIDAD_TICKET : BE.MaxCantidad = BE.CANTIDAD_TICKET_MAXIMO
         Next
         Return l
     End Function
@@ -339,8 +340,9 @@ Public Class MotorPromociones_BL
             BE.PRODUCTO2 = Datos.Lista(Of MotorPromocionesProductos2_BE)("SELECT codigo_producto, descuento, precio_oferta FROM motor_promocion_producto WHERE idmotor = @id AND lista = '2'", "@id", id)
             BE.MARCAS = Datos.Lista(Of MotorPromociones_BE.MarcasBE)("SELECT codigo_marca AS idmarca FROM motor_promocion_marca WHERE idmotor = @id", "@id", id)
             BE.CARACTERISTICAS = Datos.Lista(Of MotorPromociones_BE.CaracteristicasBE)("SELECT x.idmotor_parametro AS id, i.idcaracteristica, c.caracteristica AS nombre_caracteristica, " &
-                "x.valor AS idlistaitems FROM motor_promocion_parametro_caracteristica x LEFT JOIN caracteristica_item i ON i.iditem = x.valor " &
-                "LEFT JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE x.idmotor = @id", "@id", id)
+                "x.valor AS idlistaitems, i.item AS idvalorcaracteristica, cl.idlinea FROM motor_promocion_parametro_caracteristica x LEFT JOIN caracteristica_item i ON i.iditem = x.valor " &
+                "LEFT JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica LEFT JOIN motor_promocion_categoria_linea cl ON cl.idmotor = x.idmotor " &
+                "WHERE x.idmotor = @id", "@id", id) ' one per line of the promotion: a season counts on the promotion's lines
             BE.DNI = Datos.Lista(Of MotorPromocionesDNI_BE)("SELECT x.idpersona, m.porc_descuento_minimo AS descuento FROM motor_promocion_dni x JOIN motor_promocion m ON m.idmotor = x.idmotor " &
                                                             "WHERE x.idmotor = @id AND x.idpersona IS NOT NULL", "@id", id)
             BE.CONVENIO = Datos.Lista(Of MotorPromocionesConvenio_BE)("SELECT ruc, descuento, topemaximo FROM motor_promocion_convenio WHERE idmotor = @id", "@id", id)

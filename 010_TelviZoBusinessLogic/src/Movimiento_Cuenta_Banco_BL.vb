@@ -62,7 +62,7 @@ Public Class Movimiento_Cuenta_Banco_BL
             n += 1
             If d.Secuencia = 0 Then d.Secuencia = n
             l.Ejecutar("INSERT INTO movimiento_cuenta_banco_detalle (codigo_banco, cuenta_banco, movimiento, " & CamposDetalle & ") VALUES (@b, @c, @m, @" &
-                       CamposDetalle.Replace(", ", ", @") & ")", Datos.DeBE(d, "@b", BE.Codigo_Banco, "@c", BE.Cuenta_Banco, "@m", BE.Movimiento))
+                       CamposDetalle.Replace(", ", ", @") & ")", Datos.DeBE(d, "@b", BE.Codigo_Banco, "@c", BE.Cuenta_Banco, "@m", BE.Movimiento, "@idtransaccion", BE.Idtransaccion))
         Next
     End Sub
 

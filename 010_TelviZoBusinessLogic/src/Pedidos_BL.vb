@@ -199,10 +199,10 @@ Public Class Pedidos_BL
         Next
     End Sub
 
-    Public Sub Anula(ByVal Idpedido As Object, ByVal IdAuditoria As Object)
+    Public Function Anula(ByVal Idpedido As Object, ByVal IdAuditoria As Object) As Boolean
         Dim aud = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULACION")
-        Datos.Ejecutar("UPDATE pedido SET codigo_estado = '05', idauditoria = @aud WHERE idpedido = @id", "@aud", aud, "@id", CInt(Val(If(Idpedido, 0))))
-    End Sub
+        Return Datos.Ejecutar("UPDATE pedido SET codigo_estado = '05', idauditoria = @aud WHERE idpedido = @id", "@aud", aud, "@id", CInt(Val(If(Idpedido, 0)))) > 0
+    End Function
 
     Public Sub Anula2(ByVal Idorder As Object, ByVal Idecommerce As Object, ByVal Idpedido As Object, ByVal IdAuditoria As Object)
         For Each r As DataRow In PorOrden(Idorder, Idecommerce).Rows
@@ -276,6 +276,19 @@ Public Class Pedidos_BL
         If Ini Is Nothing OrElse IsDBNull(Ini) OrElse Fin Is Nothing OrElse IsDBNull(Fin) Then Return ""
         If Not IsDate(Ini) OrElse CDate(Ini).Year < 1753 Then Return ""
         Return " AND CAST(" & Campo & " AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date)"
+    End Function
+
+
+    ''' <summary>Deletes an order with its lines; not one already served (a line with cantidad_atendida).</summary>
+    Public Function eliminar(ByVal IdPedido As Object) As Boolean
+        Dim id = CInt(Val(If(IdPedido, 0)))
+        Using l As New Datos.Lote()
+            If CInt(Val(If(l.Escalar("SELECT COUNT(*) FROM pedido_detalle WHERE idpedido = @id AND COALESCE(cantidad_atendida, 0) > 0", "@id", id), 0))) > 0 Then Return False
+            l.Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @id", "@id", id)
+            Dim n = l.Ejecutar("DELETE FROM pedido WHERE idpedido = @id", "@id", id)
+            l.Confirmar()
+            Return n > 0
+        End Using
     End Function
 
 End Class

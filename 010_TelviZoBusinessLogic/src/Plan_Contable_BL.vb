@@ -8,8 +8,8 @@ Public Class Plan_Contable_BL
     End Function
 
     Public Shared Function Obtener(ByVal Cuenta As Object, ByVal IdPlanContable As Object) As Plan_Contable_BE
-        Return Datos.Obtener(Of Plan_Contable_BE)("SELECT * FROM plan_contable WHERE cuenta = @c AND idplancontable = @p",
-                                                  "@c", CStr(If(Cuenta, "")), "@p", CInt(Val(If(IdPlanContable, 0))))
+        Return If(Datos.Obtener(Of Plan_Contable_BE)("SELECT * FROM plan_contable WHERE cuenta = @c AND idplancontable = @p",
+                                                     "@c", CStr(If(Cuenta, "")), "@p", CInt(Val(If(IdPlanContable, 0)))), New Plan_Contable_BE)
     End Function
 
     ''' <summary>Accounts of the plan (or, with IdPlanContable 0, of the year) meeting the given SQL filter.</summary>

@@ -53,7 +53,7 @@ Public Class Provision_BL
         Return Datos.Tabla("SELECT * FROM movimiento_provision WHERE idprovision = @id ORDER BY secuencia", "@id", CInt(Val(If(IdProvision, 0))))
     End Function
 
-    Private Const Pagado As String = "(SELECT COALESCE(SUM(y.importe_{0}), 0) FROM movimiento_provision y WHERE y.idprovision = a.idprovision AND {1})"
+    Private Const Pagado As String = "ABS((SELECT COALESCE(SUM(y.importe_{0}), 0) FROM movimiento_provision y WHERE y.idprovision = a.idprovision AND {1}))"
 
     ''' <summary>Provisions of the year and month (0: any) meeting the given SQL filter (a: provision, b: its document type, c: its person),
     ''' with what was paid on account and the balance of the total, the guarantee fund and the detraction, in soles and dollars.

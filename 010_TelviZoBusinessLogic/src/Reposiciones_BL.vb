@@ -65,7 +65,7 @@ Public Class Reposiciones_BL
     End Function
 
     Public Shared Function traerReposicionesCabeceraPorID(ByVal IdReposicion As Object) As ReposicionesCabecera_BE
-        Return If(Datos.Obtener(Of ReposicionesCabecera_BE)("SELECT * FROM reposicion_cabecera WHERE idreposicion = @id", "@id", CInt(Val(If(IdReposicion, 0)))),
+        Return If(Datos.Obtener(Of ReposicionesCabecera_BE)("SELECT a.*, l.local FROM reposicion_cabecera a LEFT JOIN reposicion_local l ON l.idlocal = a.idlocal WHERE a.idreposicion = @id", "@id", CInt(Val(If(IdReposicion, 0)))),
                   New ReposicionesCabecera_BE)
     End Function
 
@@ -145,6 +145,23 @@ Public Class Reposiciones_BL
 
     Public Shared Function cerrar(ByVal IdReposicion As Object, ByVal IdAuditoria As Object) As Boolean
         Return CambiarEstado(IdReposicion, IdAuditoria, "12", "CIERRE")
+    End Function
+
+    ''' <summary>The same annulment, as the transfer lists of the stores call it.</summary>
+    Public Shared Function Anula(ByVal IdReposicion As Object, ByVal IdAuditoria As Object) As Boolean
+        Return anular(IdReposicion, IdAuditoria)
+    End Function
+
+    ''' <summary>Deletes a transfer still open and not sent, with its lines.</summary>
+    Public Shared Function eliminar(ByVal IdReposicion As Object) As Boolean
+        Using l As New Datos.Lote()
+            Dim id = CInt(Val(If(IdReposicion, 0)))
+            l.Ejecutar("DELETE FROM reposicion_detalle WHERE idreposicion IN (SELECT idreposicion FROM reposicion_cabecera WHERE idreposicion = @id AND codigo_estado = '01' " &
+                       "AND COALESCE(flag_enviado, 'N') = 'N')", "@id", id)
+            If l.Ejecutar("DELETE FROM reposicion_cabecera WHERE idreposicion = @id AND codigo_estado = '01' AND COALESCE(flag_enviado, 'N') = 'N'", "@id", id) = 0 Then Return False
+            l.Confirmar()
+        End Using
+        Return True
     End Function
 
     Private Shared Function CambiarEstado(ByVal IdReposicion As Object, ByVal IdAuditoria As Object, ByVal Estado As String, ByVal Movimiento As String) As Boolean

@@ -100,7 +100,7 @@ Public Class Varios_BL
         Return Datos.Tabla("SELECT k1.idalmacen AS almacen1, CAST(k1.numero_serie AS varchar(10)) || '-' || CAST(k1.numero_documento AS varchar(20)) AS doc1, k1.fecha AS fecha1, " &
             "(SELECT SUM(d.cantidad) FROM detalle_kardex d WHERE d.idkardex = k1.idkardex) AS unidades1, k2.idalmacen AS almacen2, " &
             "CAST(k2.numero_serie AS varchar(10)) || '-' || CAST(k2.numero_documento AS varchar(20)) AS doc2, k2.fecha AS fecha2, " &
-            "(SELECT SUM(d.cantidad) FROM detalle_kardex d WHERE d.idkardex = k2.idkardex) AS unidades2 FROM kardex k1 " &
+            "(SELECT SUM(d.cantidad) FROM detalle_kardex d WHERE d.idkardex = k2.idkardex) AS unidades2, k1.idkardex AS idpartida, k1.idauditoria, k1.codigo_estado FROM kardex k1 " &
             "LEFT JOIN kardex k2 ON k2.idkardex_referencia = k1.idkardex WHERE k1.tipo_movimiento = 'S' AND k1.idalmacen_destino IS NOT NULL " &
             "AND (@a = 0 OR k1.idalmacen = @a) AND k1.fecha >= @desde AND k1.fecha < @hasta ORDER BY k1.fecha",
             "@a", IdAlmacen, "@desde", CDate(If(Desde, Date.MinValue)).Date, "@hasta", CDate(If(Hasta, Now)).Date.AddDays(1))
@@ -113,6 +113,16 @@ Public Class Varios_BL
             "pg_relation_size(c.oid) / 1048576.0 AS data_mb, pg_indexes_size(c.oid) / 1024 AS index_kb, pg_indexes_size(c.oid) / 1048576.0 AS index_mb " &
             "FROM pg_class c INNER JOIN pg_namespace n ON n.oid = c.relnamespace WHERE c.relkind = 'r' AND n.nspname = current_schema() " &
             "ORDER BY pg_total_relation_size(c.oid) DESC LIMIT @top", "@top", Top)
+    End Function
+
+
+    ''' <summary>Annuls the exit document of a transfer (its idkardex).</summary>
+    Public Shared Function Anula(ByVal IdKardex As Object, ByVal IdAuditoria As Object) As Boolean
+        Return Kardex_BL.Anula(IdKardex, IdAuditoria)
+    End Function
+
+    Public Shared Function eliminar(ByVal IdKardex As Object) As Boolean
+        Return Kardex_BL.eliminar(IdKardex)
     End Function
 
 End Class

@@ -89,4 +89,15 @@ Public Class Venta_BL
         Return r(c)
     End Function
 
+
+    ''' <summary>Annuls a sale (cabecera_documento, by idtransaccion) as Documento_Transaccion_BL does.</summary>
+    Public Shared Function Anula(ByVal IdTransaccion As Object, ByVal IdAuditoria As Object) As Boolean
+        Return Documento_Transaccion_BL.Anula(IdTransaccion, IdAuditoria)
+    End Function
+
+    ''' <summary>Deletes a sale that has no collections.</summary>
+    Public Shared Function eliminar(ByVal IdTransaccion As Object) As Boolean
+        Return Documento_Transaccion_BL.eliminar(IdTransaccion)
+    End Function
+
 End Class

@@ -96,4 +96,15 @@ Public Class VentasBI_BL
                        "@e", CInt(Val(If(IdEmpresa, 0))), "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1))
     End Sub
 
+
+    ''' <summary>Annuls a sale (cabecera_documento, by idtransaccion) as Documento_Transaccion_BL does.</summary>
+    Public Shared Function Anula(ByVal IdTransaccion As Object, ByVal IdAuditoria As Object) As Boolean
+        Return Documento_Transaccion_BL.Anula(IdTransaccion, IdAuditoria)
+    End Function
+
+    ''' <summary>Deletes a sale that has no collections.</summary>
+    Public Shared Function eliminar(ByVal IdTransaccion As Object) As Boolean
+        Return Documento_Transaccion_BL.eliminar(IdTransaccion)
+    End Function
+
 End Class

@@ -75,7 +75,7 @@ Public Class Voucher_BL
     End Sub
 
     Public Shared Function Obtener_Cabecera(ByVal IdVoucher As Object) As Voucher_BE
-        Return Datos.Obtener(Of Voucher_BE)("SELECT * FROM voucher WHERE idvoucher = @id", "@id", CInt(Val(If(IdVoucher, 0))))
+        Return If(Datos.Obtener(Of Voucher_BE)("SELECT * FROM voucher WHERE idvoucher = @id", "@id", CInt(Val(If(IdVoucher, 0)))), New Voucher_BE)
     End Function
 
     Public Shared Function Obtener_IdAuditoria(ByVal IdVoucher As Object) As Integer

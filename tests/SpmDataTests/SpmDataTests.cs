@@ -1,7 +1,6 @@
 using System;
 using System.Configuration;
 using System.Linq;
-using System.Reflection;
 using BRITELIX;
 using SPMBL;
 using SPMDL;
@@ -13,16 +12,6 @@ namespace SpmDataTests
     /// (catalog torberio_cpe, from App.config), as the program runs it.</summary>
     public class SpmDataTests
     {
-        static SpmDataTests()
-        {
-            // xunit's -noappdomain keeps the runner's configuration: put this assembly's App.config in force.
-            var setup = (AppDomainSetup)typeof(AppDomain).GetProperty("SetupInformationNoCopy", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(AppDomain.CurrentDomain);
-            setup.ConfigurationFile = typeof(SpmDataTests).Assembly.Location + ".config";
-            var manager = typeof(ConfigurationManager);
-            object system = Activator.CreateInstance(manager.Assembly.GetType("System.Configuration.ClientConfigurationSystem"), true);
-            manager.GetMethod("ChangeConfigurationSystem", BindingFlags.Static | BindingFlags.NonPublic).Invoke(null, new[] { system });
-        }
-
         static string Numero() => "T001-" + (Environment.TickCount & 0xFFFFF);
 
         // SqlClient refuses the entity's unset dates (DateTime.MinValue), so every call sets them, as 002 does.

@@ -1,8 +1,9 @@
-' The tests share the settings and the database rows they make: one at a time.
+' The tests share the settings and General's tables (some change usuario_id for a moment): one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>What every test needs, as the program's start does: the settings writable (General.Conexion() writes idsucursal;
-''' Mono's are read-only) and General.CredencialSistema taken from them. The runner applies this assembly's App.config.</summary>
+''' <summary>What every test of the business layer needs, as the program's start does: the settings of the test's
+''' App.config writable (General.Conexion() sets idsucursal; see AjustesEscribibles) and General.CredencialSistema taken
+''' from them. Shared by the VB test projects.</summary>
 Module Entorno
 
     Private ReadOnly Listo As Boolean = Preparar()

@@ -1,0 +1,57 @@
+Imports System.Configuration
+Imports TelviZo.BusinessEntities
+Imports TelviZo.BusinessLogic
+' Inicio, which Buscar_Nro_Doc calls to reload a person found by its document number, in the
+' manner of Man_Cliente_Edit.
+Partial Public Class ClienteEdit
+
+    Public Sub Inicio()
+        Try
+            Buscar_NroDoc = False
+            cbTipoDoc.Properties.DataSource = Tipo_Identidad_BL.Lista_CB()
+            If _Id_Registro > 0 Then
+                BE = Persona_BL.Obtener(_Id_Registro)
+                IdAuditoria = BE.IdAuditoria
+                Flag_PNatural = BE.Flag_PNatural
+                btnPerNatural.Checked = (Flag_PNatural = "S")
+                btnPerJuridica.Checked = (Flag_PNatural <> "S")
+                cbTipoDoc.EditValue = BE.Tipo_Identidad
+                txtNroDoc.EditValue = BE.Numero_Identidad
+                chProveedoresVarios.EditValue = BE.Flag_Multiple
+                txtApePaterno.EditValue = BE.Apellido_Paterno
+                txtApeMaterno.EditValue = BE.Apellido_Materno
+                txtNombre.EditValue = BE.Nombres
+                txtRazonSocial.EditValue = BE.Persona
+                txtNombreComercial.EditValue = BE.Nombre_Comercial
+                rgExtranjero.EditValue = BE.Flag_Extranjero
+                busPais.Codigo = BE.Codigo_Pais
+                txtDireccion.EditValue = BE.Direccion
+                txtDireccionEntrega.EditValue = BE.Direccion_entrega
+                chActivo.EditValue = BE.Codigo_Estado
+                chClienteProveedor.EditValue = BE.Flag_Cliente_Proveedor
+                txtEmail.EditValue = BE.EMail1
+                txtCelular.EditValue = BE.Movil
+                chkNoCumple.EditValue = BE.flag_fecha_nac
+                rgSexo.EditValue = BE.Sexo
+                deFechaNacimiento.EditValue = BE.fecha_nac
+                txtUbigeo.EditValue = BE.Ubigeo
+                txtObservacion.EditValue = BE.observacion
+                Dim canal = Persona_BL.traerCanalCliente(_Id_Registro)
+                cboClienteCanalCliente.Codigo = canal.Idcanal
+                cboListaPrecios.Codigo = canal.Idlista
+                cboTipoPrecio.Codigo = canal.Idprecio
+            Else
+                cbTipoDoc.EditValue = "02"
+                cboClienteCanalCliente.Codigo = ConfigurationManager.AppSettings("idcanal")
+                cboListaPrecios.Codigo = ConfigurationManager.AppSettings("idlista")
+                cboTipoPrecio.Codigo = ConfigurationManager.AppSettings("idprecio")
+            End If
+            Cargar_Tipo_Persona()
+            Buscar_NroDoc = True
+            personaliza()
+        Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        End Try
+    End Sub
+
+End Class

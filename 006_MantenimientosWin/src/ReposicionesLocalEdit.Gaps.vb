@@ -1,0 +1,92 @@
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraEditors
+Imports Reportes.Win
+Imports System.Data.OleDb
+Imports TelviZo.BusinessEntities
+Imports TelviZo.BusinessEntities.General
+Imports TelviZo.BusinessLogic
+Imports Utilitarios
+' Methods this screen calls, as ReposicionesTipoEdit (the same local, fewer fields) has them, with the abbreviation added.
+Partial Public Class ReposicionesLocalEdit
+
+    Sub Salir()
+        Me.Close()
+    End Sub
+
+    Sub Inicio()
+        Try
+            ' idlocal must be set before the form loads, since the record is read even when
+            ' flag_nuevo is set. Any failure shows the alert and leaves the designer defaults in
+            ' place.
+            BE = ReposicionesLocal_BL.Obtener(idlocal)
+
+            txtLocal.EditValue = BE.Local
+            txtAbreviado.EditValue = BE.Abreviado
+            ' This holds "S" or "N", the designer's ValueChecked and ValueUnchecked.
+            chkCorner.EditValue = BE.Flag_Corner
+
+            cboSucursales.Codigo = BE.IdSucursal
+            cboPersona.Codigo = BE.IdPersona
+            cboAlmacen.Codigo = BE.IdAlmacen
+
+            txtPrioridad.EditValue = BE.Prioridad
+            txtCurvaMinima.EditValue = BE.Curva_Minima
+            txtCurvaMaxima.EditValue = BE.Curva_Maxima
+        Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        End Try
+    End Sub
+
+    Sub Grabar()
+        Dim _Idsesion As Char = ""
+        Dim _CodigoUsuario As Char = ""
+        Dim _Descripcion As Char = ""
+        Dim _Valor As Char = ""
+        Dim _Formulario As Char = ""
+        Dim _Tecla_Rapida As Char = ""
+        Dim _Menu_Contextual As Char = ""
+        Dim _Nombre_Maquina As Char = ""
+        Try
+            If Not DxValidationProvider1.Validate Then
+                Exit Sub
+            End If
+
+            BE.IdLocal = idlocal
+            BE.Local = txtLocal.EditValue
+            BE.Abreviado = txtAbreviado.EditValue
+            BE.Flag_Corner = chkCorner.EditValue
+            BE.IdSucursal = cboSucursales.Codigo
+            BE.IdPersona = cboPersona.Codigo
+            BE.IdAlmacen = cboAlmacen.Codigo
+            ' EditValue is converted implicitly here. Text that does not convert throws and ends
+            ' in the error alert, with nothing saved.
+            BE.Prioridad = txtPrioridad.EditValue
+            BE.Curva_Minima = txtCurvaMinima.EditValue
+            BE.Curva_Maxima = txtCurvaMaxima.EditValue
+            BE.IdEmpresa = 1
+
+            ' The caller must set flag_nuevo to choose between insert and update.
+            If flag_nuevo Then
+                If ReposicionesLocal_BL.Nuevo(BE, _Idsesion, _CodigoUsuario, _Nombre_Maquina, _Formulario, _Descripcion, _Tecla_Rapida, _Menu_Contextual) Then
+                    AlertControl1.Show(Me, "Nuevo Registro", "Se grabo el local: " & txtLocal.EditValue, "Ok", My.Resources.ok)
+                    ' The form closes only after a successful save. On failure it stays open with
+                    ' the entered values.
+                    Salir()
+                Else
+                    AlertControl1.Show(Me, "Error", "No se grabo el registro", "error", My.Resources.problema)
+                End If
+            Else
+                If ReposicionesLocal_BL.Actualiza(BE, _Idsesion, _CodigoUsuario, _Nombre_Maquina, _Formulario, _Descripcion, _Tecla_Rapida, _Menu_Contextual) Then
+                    AlertControl1.Show(Me, "Actualizacion de Registro", "Se actualizo el local: " & txtLocal.EditValue, "Ok", My.Resources.ok)
+                    Salir()
+                Else
+                    AlertControl1.Show(Me, "Error", "No se actualizo el registro", "error", My.Resources.problema)
+                End If
+            End If
+
+        Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        End Try
+    End Sub
+
+End Class
