@@ -209,9 +209,12 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (12, 'idproyecto', 'proyecto', 'Proyectos', 'SELECT a.idproyecto, a.proyecto, a.centro_costo FROM proyecto a WHERE a.codigo_estado = ''01'''),
     (14, 'codigo_documento', 'documento', 'Documentos', 'SELECT a.codigo_documento, a.documento, a.abreviado FROM documento a WHERE a.codigo_estado = ''01'''),
     (23, 'idpersona', 'persona', 'Personas', 'SELECT a.idpersona, a.persona, a.numero_identidad FROM persona a WHERE a.codigo_estado = ''01'''),
+    (27, 'idalmacen', 'almacen', 'Almacenes', 'SELECT a.idalmacen, a.almacen, a.codigo_almacen, a.abreviado, a.idsucursal, a.flag_ajuste, a.flag_transito FROM almacen a WHERE a.codigo_estado = ''01'''),
     (36, 'codigo_moneda', 'moneda', 'Monedas', 'SELECT a.codigo_moneda, a.moneda, a.abreviado FROM moneda a WHERE a.codigo_estado = ''01'''),
     (38, 'codigo_usuario', 'nombre', 'Usuarios', 'SELECT a.codigo_usuario, a.nombre, a.cargo FROM usuario a WHERE a.codigo_estado = ''01'''),
-    (40, 'idsucursal', 'sucursal', 'Sucursales', 'SELECT a.idsucursal, a.sucursal, a.idempresa FROM m_sucursales a WHERE a.codigo_estado = ''01''');
+    (40, 'idsucursal', 'sucursal', 'Sucursales', 'SELECT a.idsucursal, a.sucursal, a.idempresa FROM m_sucursales a WHERE a.codigo_estado = ''01'''),
+    (5086, 'idpersona', 'persona', 'Personas', 'SELECT a.idpersona, a.persona, a.numero_identidad, t.tipo AS tipo_persona FROM persona a JOIN persona_tipo t ON t.idpersona = a.idpersona WHERE a.codigo_estado = ''01'''),
+    (5324, 'idimpresora', 'marca', 'Impresoras', 'SELECT a.idimpresora, a.marca, a.codigo, a.ruta, a.uso FROM impresoras a WHERE a.codigo_estado = ''01''');
 
 INSERT INTO mb_demo.encuesta_pregunta (idencuesta, idpregunta, pregunta, idtipopregunta, orden, idempresa, idsucursal) VALUES
     (1, 1, '¿Cómo califica la atención recibida?', 1, 1, 1, 0), (1, 2, '¿Recomendaría la tienda?', 2, 2, 1, 0);

@@ -16,6 +16,10 @@ Public Class ParametrosDescuento
     Public Property IdCaracteristica As Integer
     Public Property Codigo_marca As Integer
     Public Property Dscto As Decimal
-    Public Property TieneMarcaParametrizada As Boolean
+
+    ''' <summary>True when the motor's brand is the item's brand (Codigo_marca, filled from the sale line's codigo_marca).</summary>
+    Public Function TieneMarcaParametrizada(ByVal marca As MotorPromociones_BE.MarcasBE) As Boolean
+        Return marca IsNot Nothing AndAlso marca.IDMARCA = Codigo_marca
+    End Function
 
 End Class

@@ -147,7 +147,7 @@ Public Class RegAsistencia
     End Sub
 
     Sub Nuevo()
-        Dim frm As New RegAsistencia_Edit
+        Dim frm As New RegAsistencias_Edit
         frm.IdSucursal = IdSucursal
         frm.Sucursal = Sucursal
         frm.IdReloj = IdReloj

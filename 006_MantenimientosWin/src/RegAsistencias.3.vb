@@ -93,7 +93,7 @@ Partial Public Class RegAsistencias
 
     Sub Nuevo()
 
-        Dim Formulario As New RegAsistencias_Manual
+        Dim Formulario As New RegAsistencias_Edit
 
         Formulario.IdSucursal = Me.IdSucursal
         Formulario.Sucursal = Me.Sucursal

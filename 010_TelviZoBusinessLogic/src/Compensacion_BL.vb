@@ -81,6 +81,20 @@ Public Class Compensacion_BL
         Return If(Datos.Obtener(Of Compensacion_BE)("SELECT * FROM compensacion WHERE idcompensacion = @id", "@id", CInt(Val(If(IdCompensacion, 0)))), New Compensacion_BE)
     End Function
 
+    ''' <summary>Compensations dated between the two days, with the person, the amount in soles and dollars, the project, the
+    ''' voucher's number (comprobante) and the state's name, as the grid of Tran_Compensacion shows them.</summary>
+    Public Shared Function Listar_Todos(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idcompensacion, a.fecha, a.idpersona, p.persona, a.glosa, a.codigo_moneda, a.tipo_cambio, a.importe, " &
+            "CASE WHEN a.codigo_moneda = '02' THEN a.importe * a.tipo_cambio ELSE a.importe END AS importe_soles, " &
+            "CASE WHEN a.codigo_moneda = '02' THEN a.importe ELSE a.importe / NULLIF(a.tipo_cambio, 0) END AS importe_dolares, " &
+            "pr.proyecto, a.idvoucher, v.voucher, v.idauditoria AS idauditoria_vou, " &
+            "v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, " &
+            "a.flag_contabilizado, a.codigo_estado, COALESCE(e.estado, a.codigo_estado) AS estado, a.idauditoria FROM compensacion a " &
+            "LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto LEFT JOIN voucher v ON v.idvoucher = a.idvoucher " &
+            "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE a.fecha >= @fi AND a.fecha < @ff ORDER BY a.fecha, a.idcompensacion",
+            "@fi", CDate(FechaIni).Date, "@ff", CDate(FechaFin).Date.AddDays(1))
+    End Function
+
     ''' <summary>Lines of the compensation with the names of account, person and document, amounts in both currencies and
     ''' codigo/tipo (C account, P item, O concept) for the screens' lookups.</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal IdCompensacion As Object) As DataTable

@@ -460,6 +460,21 @@ Public Class Compra_Orden_BL
                            " ORDER BY s.idsolicitud, sd.codigo_producto", "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
+    ''' <summary>Purchases of the period per product family and supplier: lines (not annulled) of approved orders issued between
+    ''' the dates, quantity and amount in soles (dollar orders at the order's rate), by category, line, subline and supplier.</summary>
+    Public Shared Function ComprasPorFamilia(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
+        Return Datos.Tabla("SELECT COALESCE(fc.categoria, pr.categoria, '') AS categoria, COALESCE(fl.linea, pr.linea, '') AS linea, COALESCE(fs.sublinea, pr.sublinea, '') AS sublinea, " &
+            "COALESCE(pr.codigo_categoria, 0) AS idcategoria, COALESCE(pr.codigo_linea, 0) AS idlinea, COALESCE(pr.codigo_sublinea, 0) AS idsublinea, p.persona, " &
+            "SUM(b.cantidad) AS cantidad, SUM(CASE WHEN a.codigo_moneda = '02' THEN b.importe_total * a.tipo_cambio ELSE b.importe_total END) AS importe " &
+            "FROM compras_orden_cabecera a INNER JOIN compras_orden_detalle b ON b.idorden = a.idorden LEFT JOIN producto pr ON pr.codigo_producto = b.codigo_producto " &
+            "LEFT JOIN familia_categoria fc ON fc.idcategoria = pr.codigo_categoria LEFT JOIN familia_linea fl ON fl.idcategoria = pr.codigo_categoria AND fl.idlinea = pr.codigo_linea " &
+            "LEFT JOIN familia_sublinea fs ON fs.idcategoria = pr.codigo_categoria AND fs.idlinea = pr.codigo_linea AND fs.idsublinea = pr.codigo_sublinea " &
+            "LEFT JOIN persona p ON p.idpersona = a.idpersona WHERE a.flag_aprobado = 'S' AND a.codigo_estado <> '05' AND b.codigo_estado <> '05'" &
+            Fechas("a.fecha_emision", FechaIni, FechaFin) & " GROUP BY COALESCE(fc.categoria, pr.categoria, ''), COALESCE(fl.linea, pr.linea, ''), COALESCE(fs.sublinea, pr.sublinea, ''), " &
+            "COALESCE(pr.codigo_categoria, 0), COALESCE(pr.codigo_linea, 0), COALESCE(pr.codigo_sublinea, 0), p.persona ORDER BY 9 DESC",
+            "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
+    End Function
+
     ''' <summary>Purchases of the period per supplier (0 all) and currency: orders, amounts in soles and dollars.</summary>
     Public Shared Function resumenCompras(ByVal IdProveedor As Integer, ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
         Return Datos.Tabla("SELECT o.idpersona, o.persona, o.codigo_moneda, o.mon, COUNT(*) AS ordenes, SUM(o.importe_total) AS importe_total, SUM(o.importe_soles) AS importe_soles, " &

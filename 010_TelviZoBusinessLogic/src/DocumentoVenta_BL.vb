@@ -187,6 +187,12 @@ Public Class DocumentoVenta_BL
         Return True
     End Function
 
+    ''' <summary>This store's sales on hold: one row per hold (time, reference, customer, lines, total).</summary>
+    Public Shared Function Listar_Todos_Temporal() As DataTable
+        Return Datos.Tabla("SELECT hora_reserva, glosa_reserva, MAX(idpersona) AS idpersona, MAX(nombre) AS nombre, COUNT(*) AS items, SUM(importe_total) AS importe_total " &
+                           "FROM documento_venta_temporal WHERE idsucursal = @suc GROUP BY hora_reserva, glosa_reserva ORDER BY hora_reserva", "@suc", Datos.IdSucursal())
+    End Function
+
     ''' <summary>The lines of a sale on hold, as the sale grid holds them.</summary>
     Public Shared Function Listar_Todos_Detalles_Temporal(ByVal Hora_Reserva As Object, ByVal Glosa_Reserva As Object) As DataTable
         Return Datos.Tabla("SELECT t.secuencia, t.codigo_producto, COALESCE(p.producto, t.producto) AS producto, p.codigo_unimed, p.codigo_categoria AS idcategoria, t.cantidad, " &

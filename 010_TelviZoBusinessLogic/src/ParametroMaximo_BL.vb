@@ -5,7 +5,7 @@ Public Class ParametroMaximo_BL
     Public Shared Function Listar_Todos(ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.idlocal, l.codigo AS codtienda, l.local AS descripcionlocal, mt.marca AS marcatienda, a.codigo_producto, p.producto AS descripcionsku, " &
             "p.codigo_padre AS ""Codigo_Padre"", p.producto_padre AS ""Descripcion_Padre"", ms.marca AS marcasku, c.categoria, li.linea, t.temporada AS temporadasku, " &
-            "co.coleccion AS coleccionsku, a.parametro_maximo, a.parametro_minimo, a.activo AS ""ACTIVO"", a.usuario_creacion, a.fecha_creacion FROM parametro_maximo a " &
+            "co.coleccion AS coleccionsku, a.parametro_maximo, a.parametro_minimo, a.usuario_creacion, a.fecha_creacion FROM parametro_maximo a " &
             "JOIN reposicion_local l ON l.idlocal = a.idlocal LEFT JOIN marca mt ON mt.codigo_marca = l.codigo_marca LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto " &
             "LEFT JOIN marca ms ON ms.codigo_marca = p.codigo_marca LEFT JOIN familia_categoria c ON c.idcategoria = p.codigo_categoria " &
             "LEFT JOIN familia_linea li ON li.idcategoria = p.codigo_categoria AND li.idlinea = p.codigo_linea LEFT JOIN temporada t ON t.codigotemporada = p.codigotemporada " &

@@ -48,22 +48,22 @@ Public Class Puntos_BL
         End Using
     End Sub
 
-    ''' <summary>Points earned and spent per card and document; Filtro is given SQL over the columns listed.</summary>
+    ''' <summary>Points earned and spent per card and document; Filtro is given SQL over the columns listed, as alias e.</summary>
     Public Function analisisPuntos(ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT * FROM (SELECT t.numero_tarjeta AS nro_tarjeta, t.nombre, m.fecha, EXTRACT(YEAR FROM m.fecha) AS anio, EXTRACT(MONTH FROM m.fecha) AS mes, " &
                            "m.documento, COALESCE(c.importe_total, m.importe) AS importe_documento, m.importe AS importe_venta, mo.abreviado AS moneda, s.sucursal AS punto_emision, " &
-                           "CASE WHEN m.puntos > 0 THEN m.puntos ELSE 0 END AS puntos_ganados, m.puntos AS total_puntos FROM puntos_movimiento m " &
+                           "CASE WHEN m.puntos > 0 THEN m.puntos ELSE 0 END AS puntos_ganados, m.puntos AS total_puntos, c.codigo_estado, CAST(c.fecha_documento AS date) AS fecha_documento FROM puntos_movimiento m " &
                            "INNER JOIN puntos_tarjeta t ON t.idtarjeta = m.idtarjeta LEFT JOIN cabecera_documento c ON c.idtransaccion = m.idtransaccion " &
-                           "LEFT JOIN moneda mo ON mo.codigo_moneda = c.codigo_moneda LEFT JOIN m_sucursales s ON s.idsucursal = m.idsucursal) x WHERE 1 = 1" & Datos.Filtro(Filtro) &
-                           " ORDER BY x.fecha")
+                           "LEFT JOIN moneda mo ON mo.codigo_moneda = c.codigo_moneda LEFT JOIN m_sucursales s ON s.idsucursal = m.idsucursal) e WHERE 1 = 1" & Datos.Filtro(Filtro) &
+                           " ORDER BY e.fecha")
     End Function
 
-    ''' <summary>Cards whose earned points expired with a balance left; Filtro is given SQL over the columns listed.</summary>
+    ''' <summary>Cards whose earned points expired with a balance left; Filtro is given SQL over the columns listed, as alias a.</summary>
     Public Function puntosVencidos(ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT * FROM (SELECT t.idtarjeta, t.nombre AS auxiliar, 'DNI' AS tipo_documento, t.dni, p.email1, s.sucursal AS punto_emision, " &
                            "MAX(m.fecha_vencimiento) AS vence, SUM(m.puntos) AS punto_disponibles FROM puntos_movimiento m INNER JOIN puntos_tarjeta t ON t.idtarjeta = m.idtarjeta " &
                            "LEFT JOIN persona p ON p.idpersona = t.idpersona LEFT JOIN m_sucursales s ON s.idsucursal = m.idsucursal WHERE m.fecha_vencimiento < @hoy " &
-                           "GROUP BY t.idtarjeta, t.nombre, t.dni, p.email1, s.sucursal HAVING SUM(m.puntos) > 0) x WHERE 1 = 1" & Datos.Filtro(Filtro), "@hoy", Today)
+                           "GROUP BY t.idtarjeta, t.nombre, t.dni, p.email1, s.sucursal HAVING SUM(m.puntos) > 0) a WHERE 1 = 1" & Datos.Filtro(Filtro), "@hoy", Today)
     End Function
 
     ''' <summary>One points movement of the card; spending more than its balance fails.</summary>

@@ -6,7 +6,7 @@ Public Class Reposiciones_BL
 
     Private Const Cabecera As String = "SELECT a.idreposicion, a.idtipo, t.tipo, a.idlocal, l.local, a.idalmacen_origen, ao.almacen AS almacen_origen, a.idalmacen_destino, " &
         "ad.almacen AS almacen_destino, a.fecha_emision, a.fecha_vence, a.fecha_creacion, a.usuario_creacion, a.glosa, a.codigo_estado, e.estado, a.flag_automatico, " &
-        "a.flag_enviado, a.flag_aprobar, a.secuencia, a.idreposicion_origen, a.idinterface, a.idkardex_origen, a.idempresa, a.idauditoria, l.rol_pedido, " &
+        "a.flag_enviado, a.secuencia, a.idreposicion_origen, a.idinterface, a.idkardex_origen, a.idempresa, a.idauditoria, l.rol_pedido, " &
         "CAST(NULL AS varchar(30)) AS oc, CAST(NULL AS varchar(30)) AS pe_referencia, CAST(NULL AS varchar(30)) AS trf_referencia, 'N' AS nuevo_despacho, " &
         "a.flag_automatico AS FLAG_REPO_AUTOMATICA, CAST(NULL AS varchar(30)) AS estado_gr, CAST(NULL AS timestamp) AS fecha_creacion_gr, " &
         "CAST(a.idreposicion_origen AS varchar(20)) AS ""documentoReq"", " &

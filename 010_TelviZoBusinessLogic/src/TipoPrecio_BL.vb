@@ -15,4 +15,14 @@ Public Class TipoPrecio_BL
         Return BE.Idprecio > 0
     End Function
 
+    Public Shared Function actualiza(ByVal BE As TipoPrecio_BE) As Boolean
+        Using l As New Datos.Lote()
+            BE.Idauditoria = l.Auditar(BE.Idauditoria, "MODIFICACION")
+            Dim n = l.Ejecutar("UPDATE tipo_precio SET descripcion = @Descripcion, identificador = @Identificador, impuesto = @Impuesto, idauditoria = @Idauditoria " &
+                               "WHERE idprecio = @Idprecio", Datos.DeBE(BE))
+            l.Confirmar()
+            Return n > 0
+        End Using
+    End Function
+
 End Class

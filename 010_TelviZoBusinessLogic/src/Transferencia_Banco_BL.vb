@@ -74,6 +74,83 @@ Public Class Transferencia_Banco_BL
             "@a", CInt(Val(If(Anio, 0))), "@m", CInt(Val(If(Mes, 0))))
     End Function
 
+    ''' <summary>Records (or records again) the voucher of the transfer from what is stored: the destination account's ledger
+    ''' account on the debit side for importe_destino, the origin's on the credit side for importe, in book codigo_libro_transferencia;
+    ''' ties it to the transfer and its two movements.</summary>
+    Public Shared Function Contabiliza(ByVal Codigo_Transferencia As Object, ByVal IdAuditoria As Object) As Boolean
+        Dim BE = Obtener(Codigo_Transferencia)
+        If BE.Codigo_Transferencia = 0 Then Return False
+        Dim Vou As New Voucher_BE
+        Vou.IdVoucher = BE.IdVoucher
+        Vou.IdAuditoria = Voucher_BL.Obtener_IdAuditoria(BE.IdVoucher)
+        Vou.Anio = BE.Fecha.Year
+        Vou.Mes = BE.Fecha.Month
+        Vou.Codigo_Libro = ConfigurationManager.AppSettings("codigo_libro_transferencia")
+        Vou.Fecha = BE.Fecha
+        Vou.Glosa = BE.Glosa
+        Vou.Tipo_Cambio = BE.Tipo_Cambio
+        Vou.Flag_Automatico = "S"
+        Vou.Codigo_Moneda = BE.Codigo_Moneda
+        Vou.Moneda = If(BE.Codigo_Moneda = "01", "S", "$")
+        Vou.Codigo_Transferencia = BE.Codigo_Transferencia
+        Vou.Detalles = New List(Of Voucher_BE.DetalleBE) From {
+            Linea(BE, 1, BE.Codigo_Banco_Destino, BE.Cuenta_Banco_Destino, "D", BE.Importe_Destino, BE.Codigo_Moneda_Destino),
+            Linea(BE, 2, BE.Codigo_Banco_Origen, BE.Cuenta_Banco_Origen, "H", BE.Importe, BE.Codigo_Moneda)}
+        Using l As New Datos.Lote()
+            Dim idv = Voucher_BL.Grabar(l, Vou)
+            If idv = 0 Then Return False
+            Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0))), "CONTABILIZACION")
+            l.Ejecutar("UPDATE transferencia_banco SET idvoucher = @v, flag_contabilizado = 'S', anio_contable = @a, mes_contable = @m, libro_contable = @lib, " &
+                       "voucher_contable = (SELECT voucher FROM voucher WHERE idvoucher = @v), idauditoria = @aud WHERE codigo_transferencia = @t",
+                       "@v", idv, "@a", Vou.Anio, "@m", Vou.Mes, "@lib", Vou.Codigo_Libro, "@aud", aud, "@t", BE.Codigo_Transferencia)
+            l.Ejecutar("UPDATE movimiento_cuenta_banco SET idvoucher = @v, flag_contabilizado = 'S' WHERE codigo_tranferencia = @t", "@v", idv, "@t", BE.Codigo_Transferencia)
+            l.Confirmar()
+            Return True
+        End Using
+    End Function
+
+    Private Shared Function Linea(ByVal BE As Transferencia_Banco_BE, ByVal Secuencia As Integer, ByVal Banco As String, ByVal Cuenta As String, ByVal DH As String,
+                                  ByVal Importe As Decimal, ByVal Moneda As String) As Voucher_BE.DetalleBE
+        Dim d As New Voucher_BE.DetalleBE
+        d.Secuencia = Secuencia
+        d.Cuenta = General_BL.Obtener_Cuenta_CuentaBanco_Cuenta(Banco, Cuenta, BE.Fecha.Year)
+        d.Glosa = BE.Glosa
+        d.Codigo_Documento = BE.Codigo_Documento
+        d.Documento = BE.Documento
+        d.Centro_Costo = ""
+        d.DH = DH
+        d.Analitico = ""
+        d.Fecha = BE.Fecha
+        d.Flag_Inafecto = "S"
+        d.Flag_Afecto = "N"
+        d.Tipo_Cambio = BE.Tipo_Cambio
+        d.Codigo_Moneda = Moneda
+        d.Moneda = If(Moneda = "01", "S", "$")
+        If Moneda = "01" Then
+            d.Importe_Soles = Math.Round(Importe, 2)
+            d.Importe_Dolares = If(BE.Tipo_Cambio = 0, 0, Math.Round(Importe / BE.Tipo_Cambio, 2))
+        Else
+            d.Importe_Soles = Math.Round(Importe * BE.Tipo_Cambio, 2)
+            d.Importe_Dolares = Math.Round(Importe, 2)
+        End If
+        Return d
+    End Function
+
+    ''' <summary>Moves the transfer, its two movements and its voucher to another date, noting the reason in the audit trails.</summary>
+    Public Shared Function Cambio_Periodo(ByVal Codigo_Transferencia As Object, ByVal IdAuditoria As Object, ByVal Fecha As Object, ByVal Obs As Object) As Boolean
+        Using l As New Datos.Lote()
+            Dim f = CDate(Fecha), t = CInt(Val(If(Codigo_Transferencia, 0)))
+            Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0))), "CAMBIO DE PERIODO", CStr(If(Obs, "")))
+            Dim n = l.Ejecutar("UPDATE transferencia_banco SET fecha = @f, anio_contable = @a, mes_contable = @m, idauditoria = @aud WHERE codigo_transferencia = @t",
+                               "@f", f, "@a", f.Year, "@m", f.Month, "@aud", aud, "@t", t)
+            l.Ejecutar("UPDATE movimiento_cuenta_banco SET fecha = @f, anio_contable = @a, mes_contable = @m WHERE codigo_tranferencia = @t", "@f", f, "@a", f.Year, "@m", f.Month, "@t", t)
+            Dim v = l.Tabla("SELECT v.idvoucher, v.idauditoria FROM transferencia_banco a INNER JOIN voucher v ON v.idvoucher = a.idvoucher WHERE a.codigo_transferencia = @t", "@t", t)
+            If v.Rows.Count > 0 Then Movimiento_Cuenta_Banco_BL.CambiarPeriodoVoucher(l, v.Rows(0)("idvoucher"), v.Rows(0)("idauditoria"), f, Obs)
+            l.Confirmar()
+            Return n > 0
+        End Using
+    End Function
+
     ''' <summary>Deletes the transfer, its two movements and its voucher.</summary>
     Public Shared Function Elimina(ByVal Codigo_Transferencia As Object, ByVal IdVoucher As Object) As Boolean
         Using l As New Datos.Lote()

@@ -26,6 +26,14 @@ Public Class Transformaciones_BL
             "WHERE t.idorden = d.idorden AND t.codigo_producto = d.codigo_producto AND x.codigo_estado <> '05') ORDER BY o.numero_orden, d.secuencia")
     End Function
 
+    ''' <summary>The transformations issued between the two dates (the list screen).</summary>
+    Public Function traerTodos(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
+        Return Datos.Tabla("SELECT t.idtransformacion, t.fecha_emision, a.almacen, t.obs, t.tipo_cambio, t.flag_aprobacion, e.estado, t.idkardex_salida, t.idkardex_entrada " &
+            "FROM transformacion t LEFT JOIN almacen a ON a.idalmacen = t.idalmacen LEFT JOIN estado e ON e.codigo_estado = t.codigo_estado " &
+            "WHERE t.fecha_emision >= @ini AND t.fecha_emision < @fin ORDER BY t.fecha_emision, t.idtransformacion",
+            "@ini", CDate(FechaIni).Date, "@fin", CDate(FechaFin).Date.AddDays(1))
+    End Function
+
     Public Function traerTransformacionPoriD(ByVal IdTransformacion As Object) As TransformacionesBE
         Dim BE = Datos.Obtener(Of TransformacionesBE)("SELECT idtransformacion, idalmacen, fecha_emision, tipo_cambio, obs, flag_aprobacion, codigo_estado, idauditoria FROM transformacion " &
                                                      "WHERE idtransformacion = @id", "@id", Kardex_BL.Id(IdTransformacion))

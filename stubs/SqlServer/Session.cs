@@ -265,7 +265,7 @@ sealed class Session
             return true;
         }
         catch (ReturnSignal) { return true; }
-        catch (Exception e) when (!savepoint && w.Length == written && pg.FullState.HasFlag(System.Data.ConnectionState.Broken))
+        catch (Exception) when (!savepoint && w.Length == written && pg.FullState.HasFlag(System.Data.ConnectionState.Broken))
         {
             // PostgreSQL was restarted under this connection: carry on with a new one.
             pg.Dispose(); tx = null;

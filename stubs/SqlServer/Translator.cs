@@ -603,11 +603,7 @@ static class Translator
         return l;
     }
 
-    static string Part(List<Tok> arg)
-    {
-        var t = arg.First(x => x.Kind != K.Ws);
-        return t.Kind == K.Str ? t.Text.ToLowerInvariant() : t.Text.ToLowerInvariant();
-    }
+    static string Part(List<Tok> arg) => arg.First(x => x.Kind != K.Ws).Text.ToLowerInvariant();
 
     /// <summary>T-SQL functions whose form differs; null leaves the call as it is.</summary>
     static List<Tok> Function(string name, List<List<Tok>> a)

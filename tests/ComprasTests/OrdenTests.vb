@@ -63,4 +63,15 @@ Public Class OrdenTests
         Assert.Null(Compra_Orden_BL.buscaAprobadorSuperior(fila("idbandeja"), 2, False))
     End Sub
 
+    <Fact>
+    Public Sub Compras_por_familia_suman_las_ordenes_aprobadas()
+        Dim filtro = "idcategoria=1 AND idlinea=1 AND idsublinea=1 AND persona='PROVEEDOR DEMO S.A.C.'"
+        Dim importe = Function() Val(Compra_Orden_BL.ComprasPorFamilia(Today, Today).Compute("SUM(importe)", filtro).ToString())
+        Dim antes = importe()
+        Dim id = Orden(0, "1000100001")
+        Assert.Equal(antes, importe())
+        Assert.True(Compra_Orden_BL.cambiaEstadoOC(id, 0, "04", "APROBADA", " flag_aprobado='S', "))
+        Assert.Equal(antes + 100, importe())
+    End Sub
+
 End Class

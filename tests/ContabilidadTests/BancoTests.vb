@@ -48,4 +48,22 @@ Public Class BancoTests
         Assert.Equal("TR-04-", Left(CStr(fila("comprobante")), 6))
     End Sub
 
+    <Fact>
+    Public Sub Transferencia_sin_asiento_se_contabiliza_y_cambia_de_periodo()
+        Dim fecha = New Date(2026, 6, New Random().Next(1, 28))
+        Dim T As New Transferencia_Banco_BE With {.Fecha = fecha, .Tipo_Cambio = 3.75D, .Codigo_Banco_Origen = Banco, .Cuenta_Banco_Origen = Soles, .Codigo_Banco_Destino = Banco,
+            .Cuenta_Banco_Destino = Dolares, .Codigo_Moneda = "01", .Codigo_Moneda_Destino = "02", .Importe = 375D, .Importe_Destino = 100D, .Glosa = "TRANSFERENCIA"}
+        Dim codigo = Transferencia_Banco_BL.Nuevo(T, Nothing, Nothing, Nothing)
+
+        Assert.True(Transferencia_Banco_BL.Contabiliza(codigo, T.IdAuditoria))
+        Dim fila = Transferencia_Banco_BL.Listar_Todos(2026, 6).Select("codigo_transferencia=" & codigo)(0)
+        Dim lineas = Voucher_BL.Listar_Todos_Detalles(fila("idvoucher"), "")
+        Assert.Equal("1042", CStr(lineas.Select("dh='D'")(0)("cuenta")))
+        Assert.Equal(375D, CDec(lineas.Select("dh='H' AND cuenta='1041'")(0)("importe_soles")))
+        Assert.Equal("N", Voucher_BL.Obtener_Cabecera(fila("idvoucher")).Asiento_Descuadrado)
+
+        Assert.True(Transferencia_Banco_BL.Cambio_Periodo(codigo, fila("idauditoria"), New Date(2026, 7, 1), "CAMBIO"))
+        Assert.Equal("TR-07-", Left(CStr(Transferencia_Banco_BL.Listar_Todos(2026, 7).Select("codigo_transferencia=" & codigo)(0)("comprobante")), 6))
+    End Sub
+
 End Class

@@ -36,6 +36,8 @@ Public Class CompensacionTests
         Dim saldos = Provision_BL.Listar_Todos_Cabecera(0, 0, "a.idprovision IN (" & factura & "," & nota & ")", False, True, False)
         Assert.All(saldos.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(0D, CDec(r("saldo_total_soles"))))
         Assert.Equal(1, Provision_BL.Listar_Todos_Movimientos(factura).Rows.Count)
+        Dim fila = Compensacion_BL.Listar_Todos(BE.Fecha, BE.Fecha).Select("idcompensacion=" & id)(0)
+        Assert.Equal("CO-05-", Left(CStr(fila("comprobante")), 6))
     End Sub
 
 End Class

@@ -32,4 +32,16 @@ Public Class ProductoTests
         Assert.Equal(0, ListaPrecio_BL.traerPrecioPorProducto(1, 1, "NO-EXISTE").Count)
     End Sub
 
+    <Fact>
+    Public Sub Tipo_de_precio_editado_se_lista_con_su_nuevo_nombre()
+        Dim BE As New TipoPrecio_BE With {.Descripcion = "PRECIO PRUEBA", .Identificador = "PRB", .Impuesto = "S"}
+        Assert.True(TipoPrecio_BL.nuevo(BE))
+        BE.Descripcion = "PRECIO MAYORISTA " & BE.Idprecio
+        BE.Impuesto = "N"
+        Assert.True(TipoPrecio_BL.actualiza(BE))
+        Dim fila = TipoPrecio_BL.traerPrecios().Select("idprecio=" & BE.Idprecio)(0)
+        Assert.Equal(BE.Descripcion, fila("descripcion"))
+        Assert.Equal("N", fila("incluye_impuesto"))
+    End Sub
+
 End Class

@@ -31,4 +31,13 @@ Public Class DocumentoVentaTests
         Assert.Equal(0, DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing))
     End Sub
 
+    <Fact>
+    Public Sub Venta_aparece_en_el_detalle_de_costos()
+        Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), New Kardex_BE, Nothing)
+        Dim fila = BL_VentasBI.DMDetalle(Today, Today).Select("idtransaccion=" & id)(0)
+        Assert.Equal(Venta.Producto, fila("codigo_producto"))
+        Assert.Equal(100D, CDec(fila("Vnta Neta")))
+        Assert.Equal(fila("costo_unitario"), fila("Costo_Unitario_Cocinado"))
+    End Sub
+
 End Class

@@ -27,7 +27,7 @@ namespace DevExpress.XtraBars.Alerter
         {
             try
             {
-                var f = new AlertForm(this, caption, text, image);
+                var f = new AlertForm(this, caption, text, hotTrackedText, image);
                 f.Show();
             }
             catch (Exception ex) when (ex is InvalidOperationException || ex is TypeInitializationException || ex is ArgumentException)
@@ -40,8 +40,9 @@ namespace DevExpress.XtraBars.Alerter
         sealed class AlertForm : Form
         {
             readonly Timer timer = new Timer();
+            readonly string hotText;
 
-            public AlertForm(AlertControl owner, string caption, string text, Image image)
+            public AlertForm(AlertControl owner, string caption, string text, string hotTrackedText, Image image)
             {
                 FormBorderStyle = FormBorderStyle.FixedToolWindow;
                 ShowInTaskbar = false;
@@ -57,6 +58,12 @@ namespace DevExpress.XtraBars.Alerter
                 Controls.Add(label);
                 Controls.Add(pic);
                 label.Click += (s, e) => Close();
+                hotText = hotTrackedText;
+                if (!string.IsNullOrEmpty(hotText))
+                {   // As in the control it stands in for, the hot-tracked text shows while the pointer is over the text.
+                    label.MouseEnter += (s, e) => label.Text = hotText;
+                    label.MouseLeave += (s, e) => label.Text = text ?? "";
+                }
                 timer.Interval = AutoFormDelay;
                 timer.Tick += (s, e) => Close();
                 timer.Start();

@@ -48,6 +48,9 @@ namespace DevExpress.XtraGrid.Columns
         {
             Type = type; Value = value; FilterString = filterString;
         }
+        public ColumnFilterInfo(ColumnFilterType type, object value, string filterString, string displayText)
+            : this(type, value, filterString) { DisplayText = displayText; }
+        public string DisplayText { get; }
         public ColumnFilterType Type { get; }
         public object Value { get; }
         public string FilterString { get; } = "";

@@ -65,6 +65,8 @@ namespace DevExpress.XtraGrid
         public GridColumnSummaryItem(SummaryItemType summaryType, string fieldName, string displayFormat)
             : base(summaryType, fieldName, displayFormat) { }
         public GridColumnSummaryItem(SummaryItemType summaryType) { SummaryType = summaryType; }
+        public GridColumnSummaryItem(SummaryItemType summaryType, string fieldName, string displayFormat, object tag)
+            : base(summaryType, fieldName, displayFormat) { Tag = tag; }
     }
 
     public class GridGroupSummaryItem : GridSummaryItem

@@ -1,0 +1,189 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Remesas_AP
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
+        Me.Bar1 = New DevExpress.XtraBars.Bar()
+        Me.btnGrabar = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
+        Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
+        Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
+        Me.lblTarjeta = New DevExpress.XtraEditors.LabelControl()
+        Me.txtTarjeta = New DevExpress.XtraEditors.TextEdit()
+        Me.lblCodigoAP = New DevExpress.XtraEditors.LabelControl()
+        Me.txtCodigoAP = New DevExpress.XtraEditors.TextEdit()
+        Me.lblImporte = New DevExpress.XtraEditors.LabelControl()
+        Me.txtImporte = New DevExpress.XtraEditors.TextEdit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        CType(Me.txtTarjeta.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtCodigoAP.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtImporte.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'BarManager1
+        '
+        Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar1})
+        Me.BarManager1.DockControls.Add(Me.barDockControlTop)
+        Me.BarManager1.DockControls.Add(Me.barDockControlBottom)
+        Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
+        Me.BarManager1.DockControls.Add(Me.barDockControlRight)
+        Me.BarManager1.Form = Me
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnGrabar, Me.btnSalir})
+        Me.BarManager1.MaxItemId = 2
+        '
+        'Bar1
+        '
+        Me.Bar1.BarName = "Herramientas"
+        Me.Bar1.DockCol = 0
+        Me.Bar1.DockRow = 0
+        Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnGrabar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir)})
+        Me.Bar1.OptionsBar.AllowQuickCustomization = False
+        Me.Bar1.OptionsBar.DrawDragBorder = False
+        Me.Bar1.OptionsBar.UseWholeRow = True
+        Me.Bar1.Text = "Herramientas"
+        '
+        'btnGrabar
+        '
+        Me.btnGrabar.Caption = "Grabar [F5]"
+        Me.btnGrabar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Right
+        Me.btnGrabar.Id = 0
+        Me.btnGrabar.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F5)
+        Me.btnGrabar.LargeGlyph = My.Resources.Resources.accept1
+        Me.btnGrabar.Name = "btnGrabar"
+        '
+        'btnSalir
+        '
+        Me.btnSalir.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.btnSalir.Caption = "Salir [ESC]"
+        Me.btnSalir.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Right
+        Me.btnSalir.Id = 1
+        Me.btnSalir.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.Escape)
+        Me.btnSalir.LargeGlyph = My.Resources.Resources._next
+        Me.btnSalir.Name = "btnSalir"
+        '
+        'barDockControls
+        '
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Size = New System.Drawing.Size(400, 40)
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Controls.Add(Me.lblTarjeta)
+        Me.PanelControl1.Controls.Add(Me.txtTarjeta)
+        Me.PanelControl1.Controls.Add(Me.lblCodigoAP)
+        Me.PanelControl1.Controls.Add(Me.txtCodigoAP)
+        Me.PanelControl1.Controls.Add(Me.lblImporte)
+        Me.PanelControl1.Controls.Add(Me.txtImporte)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 40)
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(400, 100)
+        '
+        'lblTarjeta
+        '
+        Me.lblTarjeta.Location = New System.Drawing.Point(12, 15)
+        Me.lblTarjeta.Name = "lblTarjeta"
+        Me.lblTarjeta.Text = "Tarjeta :"
+        '
+        'txtTarjeta
+        '
+        Me.txtTarjeta.Location = New System.Drawing.Point(140, 12)
+        Me.txtTarjeta.MenuManager = Me.BarManager1
+        Me.txtTarjeta.Name = "txtTarjeta"
+        Me.txtTarjeta.Properties.ReadOnly = True
+        Me.txtTarjeta.Size = New System.Drawing.Size(240, 20)
+        Me.txtTarjeta.TabIndex = 0
+        '
+        'lblCodigoAP
+        '
+        Me.lblCodigoAP.Location = New System.Drawing.Point(12, 43)
+        Me.lblCodigoAP.Name = "lblCodigoAP"
+        Me.lblCodigoAP.Text = "Código de autorización :"
+        '
+        'txtCodigoAP
+        '
+        Me.txtCodigoAP.Location = New System.Drawing.Point(140, 40)
+        Me.txtCodigoAP.MenuManager = Me.BarManager1
+        Me.txtCodigoAP.Name = "txtCodigoAP"
+        Me.txtCodigoAP.Size = New System.Drawing.Size(240, 20)
+        Me.txtCodigoAP.TabIndex = 1
+        '
+        'lblImporte
+        '
+        Me.lblImporte.Location = New System.Drawing.Point(12, 71)
+        Me.lblImporte.Name = "lblImporte"
+        Me.lblImporte.Text = "Importe :"
+        '
+        'txtImporte
+        '
+        Me.txtImporte.Location = New System.Drawing.Point(140, 68)
+        Me.txtImporte.MenuManager = Me.BarManager1
+        Me.txtImporte.Name = "txtImporte"
+        Me.txtImporte.Size = New System.Drawing.Size(240, 20)
+        Me.txtImporte.TabIndex = 2
+        '
+        'Remesas_AP
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(400, 140)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.Controls.Add(Me.barDockControlLeft)
+        Me.Controls.Add(Me.barDockControlRight)
+        Me.Controls.Add(Me.barDockControlBottom)
+        Me.Controls.Add(Me.barDockControlTop)
+        Me.KeyPreview = True
+        Me.Name = "Remesas_AP"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Pago con tarjeta"
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        Me.PanelControl1.PerformLayout()
+        CType(Me.txtTarjeta.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtCodigoAP.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtImporte.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnGrabar As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents btnSalir As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents AlertControl1 As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblTarjeta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTarjeta As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblCodigoAP As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCodigoAP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblImporte As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtImporte As DevExpress.XtraEditors.TextEdit
+End Class

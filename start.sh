@@ -1,0 +1,15 @@
+#!/usr/bin/env bash
+# Starts the program (006): builds it, brings up what it needs when it is not running (PostgreSQL with the
+# SQL Server stand-in, RabbitMQ, the WhatsApp stand-in), makes the folders its settings name, and runs it
+# under Mono; on a machine without a display, under Xvfb.
+set -eu
+cd "$(dirname "$0")"
+dotnet build 006_MantenimientosWin/src/MantenimientosWin.vbproj -nologo -v q -clp:ErrorsOnly
+bash stubs/SqlServer/start.sh
+bash stubs/RabbitMQ/start.sh
+bash stubs/WhatsApp/start.sh
+grep -o '/var/lib/telvizo/[^"]*' 006_MantenimientosWin/src/App.config | sort -u | xargs mkdir -p
+export MONO_IOMAP=all
+cd 006_MantenimientosWin/src/bin/Debug
+if [ -n "${DISPLAY:-}" ]; then exec mono MantenimientosWin.exe; fi
+exec xvfb-run -a -s "-screen 0 1280x1024x24" mono MantenimientosWin.exe
