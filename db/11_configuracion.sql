@@ -141,7 +141,7 @@ INSERT INTO mb_demo.sucursales_ubicacion (idsucursal, ubigeo, idpais, iddepartam
 INSERT INTO mb_demo.estado (codigo_estado, estado, abreviado, id_color) VALUES
     ('01', 'ACTIVO', 'ACT', -1), ('02', 'INACTIVO', 'INA', -2894893), ('03', 'PENDIENTE', 'PEN', -256), ('04', 'EN PROCESO', 'PRO', -32944),
     ('05', 'ANULADO', 'ANU', -38294), ('06', 'PAGADO', 'PAG', -7278960), ('09', 'EMITIDO', 'EMI', -657956), ('10', 'CERRADO', 'CER', -5658199),
-    ('15', 'COMPLETO', 'COM', -6632142), ('24', 'ENVIADO A SEDE', 'ENS', -4144960), ('25', 'APROBADO', 'APR', -5374161), ('26', 'CREADO', 'CRE', -1),
+    ('15', 'COMPLETO', 'COM', -6632142), ('23', 'POR APROBAR', 'XAP', -1596), ('24', 'ENVIADO A SEDE', 'ENS', -4144960), ('25', 'APROBADO', 'APR', -5374161), ('26', 'CREADO', 'CRE', -1),
     ('29', 'ATENDIDO PARCIAL', 'ATP', -10496), ('31', 'ATENDIDO Y ENVIADO', 'ATE', -3318692), ('32', 'ENVIADO PARCIAL', 'ENP', -1120086),
     ('33', 'ENVIADO ATENDIDO', 'ENA', -7357297), ('43', 'DEPOSITADO', 'DEP', -5383962);
 
@@ -213,6 +213,8 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (36, 'codigo_moneda', 'moneda', 'Monedas', 'SELECT a.codigo_moneda, a.moneda, a.abreviado FROM moneda a WHERE a.codigo_estado = ''01'''),
     (38, 'codigo_usuario', 'nombre', 'Usuarios', 'SELECT a.codigo_usuario, a.nombre, a.cargo FROM usuario a WHERE a.codigo_estado = ''01'''),
     (40, 'idsucursal', 'sucursal', 'Sucursales', 'SELECT a.idsucursal, a.sucursal, a.idempresa FROM m_sucursales a WHERE a.codigo_estado = ''01'''),
+    (53, 'idprecio', 'descripcion', 'Tipos de precio', 'SELECT a.idprecio, a.descripcion, a.identificador FROM tipo_precio a WHERE a.codigo_estado = ''01'''),
+    (55, 'idlista', 'lista', 'Listas de precios', 'SELECT a.idlista, a.lista, a.abreviado, a.codigo_moneda, a.flag_maestro, a.flag_puntoventa FROM lista_precio a WHERE a.codigo_estado = ''01'''),
     (5086, 'idpersona', 'persona', 'Personas', 'SELECT a.idpersona, a.persona, a.numero_identidad, t.tipo AS tipo_persona FROM persona a JOIN persona_tipo t ON t.idpersona = a.idpersona WHERE a.codigo_estado = ''01'''),
     (5324, 'idimpresora', 'marca', 'Impresoras', 'SELECT a.idimpresora, a.marca, a.codigo, a.ruta, a.uso FROM impresoras a WHERE a.codigo_estado = ''01''');
 

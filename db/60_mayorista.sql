@@ -156,3 +156,8 @@ INSERT INTO mb_demo.vendedor (codigo_vendedor, vendedor, abreviado, documento_id
     VALUES (1, 'VENDEDOR MAYORISTA', 'VMAY', '40000001', 'S', 1) ON CONFLICT DO NOTHING;
 SELECT setval(pg_get_serial_sequence('mb_demo.' || t, c), GREATEST(100, nextval(pg_get_serial_sequence('mb_demo.' || t, c)))) FROM (VALUES ('zona_comercial', 'idzona'), ('area_comercial', 'idarea'), ('modulo_comercial', 'idmodulo'),
     ('canal', 'idcanal'), ('vendedor', 'codigo_vendedor')) v(t, c);
+-- Transport agencies the orders are sent through (pedido.idagencia); ids are proposed by the Agencias screen.
+CREATE TABLE IF NOT EXISTS mb_demo.agencia (idagencia int PRIMARY KEY, identificado varchar(150), numero_identidad varchar(20), agencia varchar(150),
+    direccion varchar(250), glosa varchar(500), codigo_estado varchar(2) DEFAULT '01');
+INSERT INTO mb_demo.agencia (idagencia, identificado, numero_identidad, agencia, direccion, glosa) VALUES
+    (1, 'TRANSPORTES DEL NORTE SAC', '20100000011', 'AGENCIA LIMA CENTRO', 'AV. GRAU 120, LIMA', '') ON CONFLICT DO NOTHING;

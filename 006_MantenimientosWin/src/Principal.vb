@@ -56,7 +56,7 @@ Public Class Principal
     ''' </summary>
     Public Function Abrir(opcion As Menu_BE) As Form
         Dim tipo As Type = GetType(Principal).Assembly.GetType("Mantenimientos.Win." & opcion.Formulario)
-        If tipo Is Nothing Then
+        If tipo Is Nothing OrElse Not GetType(Form).IsAssignableFrom(tipo) Then
             XtraMessageBox.Show("La opción " & opcion.Menu & " no está disponible.", Text)
             Return Nothing
         End If

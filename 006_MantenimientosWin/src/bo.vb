@@ -1,3 +1,5 @@
+Imports TelviZo.BusinessEntities
+
 ''' <summary>
 ''' Tests one sale item (oq) against a list of a promotion of the engine, for Any(AddressOf ...): the season
 ''' characteristic, the category and line, the product (white list and black list) and the brand.

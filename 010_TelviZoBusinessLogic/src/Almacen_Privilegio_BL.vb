@@ -21,4 +21,17 @@ Public Class Almacen_Privilegio_BL
                                   "@a", CInt(Val(If(IdAlmacen, 0))), "@m", CInt(Val(If(IdMovimiento, 0))), "@u", Datos.Usuario())) > 0
     End Function
 
+    ''' <summary>Sets the user's R/W/D flags ('S'/'N') for the movement type in the warehouse (adds the row when missing).</summary>
+    Public Shared Function Grabar(ByVal IdAlmacen As Integer, ByVal Codigo_Usuario As String, ByVal IdMovimiento As Integer, ByVal Flag_R As String, ByVal Flag_W As String,
+                                  ByVal Flag_D As String) As Boolean
+        Dim p As Object() = {"@a", IdAlmacen, "@u", Codigo_Usuario, "@m", IdMovimiento, "@r", Flag_R, "@w", Flag_W, "@d", Flag_D}
+        Using l As New Datos.Lote()
+            If l.Ejecutar("UPDATE almacen_privilegio SET flag_r = @r, flag_w = @w, flag_d = @d WHERE idalmacen = @a AND codigo_usuario = @u AND idmovimiento = @m", p) = 0 Then
+                l.Ejecutar("INSERT INTO almacen_privilegio (idalmacen, codigo_usuario, idmovimiento, flag_r, flag_w, flag_d) VALUES (@a, @u, @m, @r, @w, @d)", p)
+            End If
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
 End Class

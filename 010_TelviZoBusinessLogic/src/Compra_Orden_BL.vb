@@ -454,9 +454,14 @@ Public Class Compra_Orden_BL
     Public Shared Function procesamientoSCOC(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
         Return Datos.Tabla("SELECT s.idsolicitud, s.numero_solicitud, s.fecha_solicitud, s.area_trabajo, s.usuario_creacion, sd.codigo_producto, sd.descripcion_articulo, sd.codigo_unimed, " &
                            "sd.cantidad_solicitada, sd.cantidad_atendida, sd.codigo_estado, o.idorden, o.numero_orden, o.fecha_emision, o.codigo_estado AS estado_orden, od.cantidad AS cantidad_oc, " &
-                           "od.cantidad_atendida AS cantidad_recibida, DATEDIFF(day, s.fecha_solicitud, o.fecha_emision) AS dias_proceso FROM compras_solicitud_cabecera s " &
+                           "od.cantidad_atendida AS cantidad_recibida, DATEDIFF(day, s.fecha_solicitud, o.fecha_emision) AS dias_proceso, s.fecha_solicitud AS fecha_sc, o.fecha_emision AS fecha_oc, " &
+                           "(SELECT MAX(m.fecha) FROM auditoria_movimiento m WHERE m.idauditoria = s.idauditoria AND m.estado = 'APROBACION') AS aprobacion_sc, " &
+                           "(SELECT MAX(m.fecha) FROM auditoria_movimiento m WHERE m.idauditoria = o.idauditoria AND m.estado = 'APROBACION') AS aprobacion_oc, " &
+                           "COALESCE(od.fecha_entrega, o.fecha_entrega) AS fecha_entrega, eo.estado AS estado_oc, od.importe_total, s.usuario_creacion AS usuario, pr.proyecto " &
+                           "FROM compras_solicitud_cabecera s " &
                            "JOIN compras_solicitud_detalle sd ON sd.idsolicitud = s.idsolicitud LEFT JOIN compras_orden_detalle od ON od.idsolicitud = sd.idsolicitud AND od.codigo_producto = sd.codigo_producto " &
-                           "LEFT JOIN compras_orden_cabecera o ON o.idorden = od.idorden AND o.codigo_estado <> '05' WHERE s.codigo_estado <> '05'" & Fechas("s.fecha_solicitud", FechaIni, FechaFin) &
+                           "LEFT JOIN compras_orden_cabecera o ON o.idorden = od.idorden AND o.codigo_estado <> '05' LEFT JOIN estado eo ON eo.codigo_estado = o.codigo_estado " &
+                           "LEFT JOIN proyecto pr ON pr.idproyecto = s.idproyecto WHERE s.codigo_estado <> '05'" & Fechas("s.fecha_solicitud", FechaIni, FechaFin) &
                            " ORDER BY s.idsolicitud, sd.codigo_producto", "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 

@@ -177,4 +177,12 @@ Public Class ConsultasVentasCaja_BL
         End Select
     End Function
 
+    ''' <summary>The payments (movimiento_caja_venta) of the customer's sale document (its codigo_movimiento_caja).</summary>
+    Public Shared Function movimientosCliente(ByVal IdCliente As Object, ByVal Codigo_Movimiento_Caja As Object) As DataTable
+        Return Datos.Tabla("SELECT m.secuencia_movimiento, m.fecha, f.forma_pagoventa, m.codigo_moneda, m.tipo_cambio, m.importe_total, m.codigo_ap, m.nc_documento, " &
+            "a.documento, a.nombre FROM movimiento_caja_venta m JOIN cabecera_documento a ON a.idtransaccion = m.idtransaccion " &
+            "LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = m.codigo_forma_pagoventa WHERE a.codigo_movimiento_caja = @c AND (@p = 0 OR a.idpersona = @p) " &
+            "ORDER BY m.fecha, m.secuencia_movimiento", "@c", CInt(Val(If(Codigo_Movimiento_Caja, 0))), "@p", CInt(Val(If(IdCliente, 0))))
+    End Function
+
 End Class

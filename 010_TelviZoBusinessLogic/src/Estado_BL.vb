@@ -14,7 +14,7 @@ Public Class Estado_BL
     End Function
 
     Public Shared Function Obtener(ByVal Codigo_Estado As String) As Estado_BE
-        Return Datos.Obtener(Of Estado_BE)("SELECT codigo_estado, estado, abreviado, id_color, idauditoria FROM estado WHERE codigo_estado = @c", "@c", Codigo_Estado)
+        Return If(Datos.Obtener(Of Estado_BE)("SELECT codigo_estado, estado, abreviado, id_color, idauditoria FROM estado WHERE codigo_estado = @c", "@c", Codigo_Estado), New Estado_BE)
     End Function
 
     Public Shared Function Actualiza(ByVal BE As Estado_BE) As Boolean

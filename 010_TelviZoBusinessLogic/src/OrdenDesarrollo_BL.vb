@@ -125,4 +125,10 @@ Public Class OrdenDesarrollo_BL
             "LEFT JOIN persona p ON p.idpersona = o.idpersona LEFT JOIN estado e ON e.codigo_estado = o.codigo_estado WHERE o.idempresa = @e ORDER BY o.idod DESC", "@e", IdEmpresa)
     End Function
 
+    ''' <summary>Moves the order on to the phase, under the responsible person, from now; the move is kept in its audit trail.</summary>
+    Public Shared Function CambiarFase(ByVal IdOD As Integer, ByVal IdFase As Integer, ByVal IdResponsable As Integer, ByVal IdAuditoria As Object) As Boolean
+        Return Datos.Ejecutar("UPDATE orden_desarrollo SET idfase = @f, idresponsable = @r, fecha_inicio_fase = CURRENT_TIMESTAMP, idauditoria = @aud WHERE idod = @id",
+                              "@f", IdFase, "@r", IdResponsable, "@id", IdOD, "@aud", Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "CAMBIO DE FASE")) > 0
+    End Function
+
 End Class

@@ -150,10 +150,21 @@ Public Class Pedidos_BL
                            "WHERE idpersona = @id ORDER BY secuencia", "@id", CInt(Val(If(Idpersona, 0))))
     End Function
 
+    ''' <summary>The transport agencies (agencia).</summary>
     Public Function Pedidos_Agencia() As DataTable
-        Return Datos.Tabla("SELECT l.idagencia, l.agencia, l.direccion, p.numero_identidad, a.comentario AS glosa, p.persona AS identificado, a.idpedido FROM pedido a " &
-                           "JOIN persona p ON p.idpersona = a.idpersona JOIN persona_local l ON l.idpersona = a.idpersona AND l.secuencia = a.idlocal " &
-                           "WHERE a.codigo_estado NOT IN ('05') AND a.idagencia <> 0 ORDER BY a.fecha DESC")
+        Return Datos.Tabla("SELECT idagencia, identificado, numero_identidad, agencia, direccion, glosa FROM agencia WHERE codigo_estado = '01' ORDER BY idagencia")
+    End Function
+
+    ''' <summary>Adds the agency under the id the screen proposes (False when that id is taken).</summary>
+    Public Function Nuevo_Agencia(ByVal BE As Pedido_Agencia_BE) As Boolean
+        If CInt(Datos.Escalar("SELECT COUNT(*) FROM agencia WHERE idagencia = @idagencia", Datos.DeBE(BE))) > 0 Then Return False
+        Return Datos.Ejecutar("INSERT INTO agencia (idagencia, identificado, numero_identidad, agencia, direccion, glosa, codigo_estado) VALUES (@idagencia, @identificado, " &
+                              "@numero_identidad, @agencia, @direccion, @glosa, '01')", Datos.DeBE(BE)) > 0
+    End Function
+
+    Public Function Actualiza_Agencia(ByVal BE As Pedido_Agencia_BE) As Boolean
+        Return Datos.Ejecutar("UPDATE agencia SET identificado = @identificado, numero_identidad = @numero_identidad, agencia = @agencia, direccion = @direccion, glosa = @glosa " &
+                              "WHERE idagencia = @idagencia", Datos.DeBE(BE)) > 0
     End Function
 
     ''' <summary>The documents generated from the order (FLAG_ENVIADO, CODIGO_ESTADO): an approved order may be undone

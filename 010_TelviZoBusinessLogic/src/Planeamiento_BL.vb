@@ -121,4 +121,21 @@ Public Class Planeamiento_BL
         l.Ejecutar("INSERT INTO plan_ba (" & String.Join(", ", nombres) & ") VALUES (@" & String.Join(", @", nombres) & ")", p.ToArray())
     End Sub
 
+    Public Function TraerPlanPorId(ByVal IdPlan As Object) As Planeamiento_BE
+        Return If(Datos.Obtener(Of Planeamiento_BE)("SELECT idplan, idtemporada, codigo_solicitante, titulo, codigo_marca, fecha_inicio, fecha_fin, tipo_plan, codigo_estado " &
+                                                   "FROM plan WHERE idplan = @id", "@id", CInt(Val(If(IdPlan, 0)))), New Planeamiento_BE)
+    End Function
+
+    ''' <summary>Adds the plan (requested by the configured user); returns its id.</summary>
+    Public Function NuevoPlan(ByVal BE As Planeamiento_BE) As Integer
+        BE.IDPLAN = Datos.Insertar("INSERT INTO plan (idtemporada, codigo_solicitante, titulo, codigo_marca, fecha_inicio, fecha_fin, tipo_plan, codigo_estado) " &
+            "VALUES (@IDTEMPORADA, @u, @TITULO, @CODIGO_MARCA, @FECHA_INICIO, @FECHA_FIN, @TIPO_PLAN, '01')", Datos.DeBE(BE, "@u", Datos.Usuario()))
+        Return BE.IDPLAN
+    End Function
+
+    Public Function ActualizarPlan(ByVal BE As Planeamiento_BE) As Boolean
+        Return Datos.Ejecutar("UPDATE plan SET titulo = @TITULO, codigo_marca = @CODIGO_MARCA, fecha_inicio = @FECHA_INICIO, fecha_fin = @FECHA_FIN, tipo_plan = @TIPO_PLAN " &
+                              "WHERE idplan = @IDPLAN", Datos.DeBE(BE)) > 0
+    End Function
+
 End Class

@@ -2,7 +2,7 @@
 Public Class ReposicionesLocalColor_BL
 
     Public Shared Function Obtener(ByVal IdLocal_Color As Integer) As ReposicionesLocalColor_BE
-        Return Datos.Obtener(Of ReposicionesLocalColor_BE)("SELECT * FROM reposicion_local_color WHERE idlocal_color = @id", "@id", IdLocal_Color)
+        Return If(Datos.Obtener(Of ReposicionesLocalColor_BE)("SELECT * FROM reposicion_local_color WHERE idlocal_color = @id", "@id", IdLocal_Color), New ReposicionesLocalColor_BE)
     End Function
 
     Public Shared Function Nuevo(ByVal BE As ReposicionesLocalColor_BE) As Boolean

@@ -87,4 +87,10 @@ Public Class ValesConsumo_BL
         End If
     End Sub
 
+    ''' <summary>The customer's vouchers that can still be redeemed (active, not applied, not automatic, valid today).</summary>
+    Public Function traerPendientes(ByVal IdPersona As Object) As DataTable
+        Return Datos.Tabla(Columnas & " WHERE v.idpersona = @p AND v.codigo_estado = '01' AND v.flag_aplicado = 'N' AND v.flag_automatico = 'N' " &
+                           "AND (v.fecha_caducidad IS NULL OR v.fecha_caducidad >= @hoy) ORDER BY v.fecha_emision, v.idvale", "@p", CInt(Val(If(IdPersona, 0))), "@hoy", Today)
+    End Function
+
 End Class

@@ -75,4 +75,23 @@ Public Class Vehiculos_BL
                               "WHERE idtipo_vehiculo = @Idtipo_vehiculo", Datos.DeBE(BE, "@aud", Datos.Auditar(Kardex_BL.Id(BE.Idauditoria), "MODIFICACION"))) > 0
     End Function
 
+    Public Function traerVehiculoPorId(ByVal Id As Object) As Vehiculos_BE
+        Return If(Datos.Obtener(Of Vehiculos_BE)("SELECT idvehiculo, placa, anio, idempresa, idmodelo_vehiculo, idtipo_vehiculo, idmarca_vehiculo, serie, identificacion, propio_renta, " &
+            "codigo_estado, comentario, CAST(idauditoria AS varchar(20)) AS idauditoria FROM vehiculo WHERE idvehiculo = @id", "@id", Kardex_BL.Id(Id)), New Vehiculos_BE)
+    End Function
+
+    ''' <summary>Adds the vehicle to the settings' company; returns its id.</summary>
+    Public Function nuevoVehiculo(ByVal BE As Vehiculos_BE) As Integer
+        BE.Idvehiculo = Datos.Insertar("INSERT INTO vehiculo (placa, anio, idempresa, idmodelo_vehiculo, idtipo_vehiculo, idmarca_vehiculo, serie, comentario, codigo_estado, idauditoria) " &
+            "VALUES (@Placa, @Anio, @e, @Idmodelo_vehiculo, @Idtipo_vehiculo, @Idmarca_vehiculo, @Serie, @Comentario, '01', @aud)",
+            Datos.DeBE(BE, "@e", Datos.IdEmpresa(), "@aud", Datos.Auditar(0, "CREACION")))
+        Return BE.Idvehiculo
+    End Function
+
+    Public Function actualizaVehiculo(ByVal BE As Vehiculos_BE) As Boolean
+        Return Datos.Ejecutar("UPDATE vehiculo SET placa = @Placa, anio = @Anio, idmodelo_vehiculo = @Idmodelo_vehiculo, idtipo_vehiculo = @Idtipo_vehiculo, " &
+            "idmarca_vehiculo = @Idmarca_vehiculo, serie = @Serie, comentario = @Comentario, idauditoria = @aud WHERE idvehiculo = @Idvehiculo",
+            Datos.DeBE(BE, "@aud", Datos.Auditar(CInt(Val(BE.Idauditoria)), "MODIFICACION"))) > 0
+    End Function
+
 End Class

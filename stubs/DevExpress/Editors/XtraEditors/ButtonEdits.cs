@@ -501,7 +501,7 @@ namespace DevExpress.XtraEditors
         {
             if (Box == null) return;
             var c = Color;
-            Box.BackColor = c.IsEmpty ? SystemColors.Window : c;
+            Box.BackColor = c.IsEmpty ? SystemColors.Window : Color.FromArgb(255, c); // a text box takes no transparent back colour
             Box.Text = c.IsEmpty ? "" : c.IsNamedColor ? c.Name : $"{c.R}, {c.G}, {c.B}";
         }
 
