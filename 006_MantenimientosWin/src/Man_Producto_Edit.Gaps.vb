@@ -70,4 +70,18 @@ Partial Public Class Man_Producto_Edit
         gvPrecios.BestFitColumns()
     End Sub
 
+    ''' <summary>
+    ''' Sends the product just saved to the online store through the products queue, the way the order
+    ''' screens send theirs (pedidos_up).
+    ''' </summary>
+    Private Sub EnviarProducto()
+        Dim correr As New RabbitMQ.EnviarColaMQ
+        correr.sendQueue("productos_up" & General.PrefijoColas, Me.BE, "", General.ConexionMQ, General.ConexionMQSQLCompact, Definiciones.Maquina)
+    End Sub
+
+    ''' <summary>An updated product goes to the online store the same way.</summary>
+    Private Sub UpdProductoEC()
+        EnviarProducto()
+    End Sub
+
 End Class
