@@ -15,12 +15,13 @@ Public Class MenuPrincipalTests
         Using principal As New Principal
             Dim modulos = filas.Where(Function(m) m.IdPadre = 0).Select(Function(m) m.Menu).ToList()
             Assert.Equal(modulos, principal.MenuPrincipal.Items.Cast(Of ToolStripMenuItem).Select(Function(i) i.Text).ToList())
-            Dim empresas = filas.Single(Function(m) m.Formulario = "Man_Empresa")
             principal.Show()
-            Dim pantalla As Form = principal.Abrir(empresas)
-            Assert.IsType(Of Man_Empresa)(pantalla)
-            Assert.Same(principal, pantalla.MdiParent)
-            Assert.Contains(pantalla, principal.MdiChildren)
+            For Each formulario In {"Clientes", "AnalisisVentas"}
+                Dim pantalla As Form = principal.Abrir(filas.Single(Function(m) m.Formulario = formulario))
+                Assert.Equal(formulario, pantalla.GetType().Name)
+                Assert.Same(principal, pantalla.MdiParent)
+                Assert.Contains(pantalla, principal.MdiChildren)
+            Next
         End Using
     End Sub
 
