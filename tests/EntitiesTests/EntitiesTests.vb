@@ -1,27 +1,12 @@
-Imports System.Collections.Specialized
 Imports System.Configuration
-Imports System.Configuration.Internal
 Imports System.IO
-Imports System.Reflection
 Imports TelviZo.BusinessEntities
 
 Public Class EntitiesTests
 
-    ' Mono hands out a read-only appSettings copy on each read; General.Conexion writes idsucursal,
-    ' as it can on .NET Framework. This gives the run one writable appSettings collection.
-    Private Class AjustesEscribibles
-        Implements IInternalConfigSystem
-        Private ReadOnly Ajustes As New NameValueCollection
-        Public Function GetSection(configKey As String) As Object Implements IInternalConfigSystem.GetSection
-            Return If(configKey = "appSettings", Ajustes, Nothing)
-        End Function
-        Public Sub RefreshConfig(sectionName As String) Implements IInternalConfigSystem.RefreshConfig
-        End Sub
-        Public ReadOnly Property SupportsUserConfig As Boolean Implements IInternalConfigSystem.SupportsUserConfig
-    End Class
-
+    ' General.Conexion writes idsucursal into appSettings, which Mono hands out read-only.
     Shared Sub New()
-        GetType(ConfigurationManager).GetMethod("ChangeConfigurationSystem", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {New AjustesEscribibles})
+        AjustesEscribibles.Instalar()
     End Sub
 
     ' With "local" False, Conexion picks its string from the second table and writes idsucursal.

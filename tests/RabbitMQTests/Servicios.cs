@@ -2,7 +2,6 @@ using System;
 using System.Configuration;
 using System.Data;
 using System.Data.SqlClient;
-using System.Reflection;
 using System.Threading;
 using RabbitMQ;
 using RabbitMQ.Client;
@@ -10,18 +9,11 @@ using RabbitMQ.Client;
 namespace RabbitMQTests
 {
     /// <summary>
-    /// What the tests share: this assembly's App.config (xunit.console -noappdomain under Mono reads the
-    /// runner's own), the connection string of torberio_queue, publishing, queue counts and waiting.
+    /// What the tests share: the settings of this assembly's App.config, the connection string of
+    /// torberio_queue, publishing, queue counts and waiting.
     /// </summary>
     static class Servicios
     {
-        static Servicios()
-        {
-            var sys = typeof(ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic | BindingFlags.Static)?.GetValue(null);
-            sys?.GetType().GetField("cfg", BindingFlags.NonPublic | BindingFlags.Instance)
-                ?.SetValue(sys, ConfigurationManager.OpenExeConfiguration(typeof(Servicios).Assembly.Location));
-        }
-
         public static string Ajuste(string clave) => ConfigurationManager.AppSettings[clave];
 
         public static string ConexionMQ => Ajuste("ConexionMQ");

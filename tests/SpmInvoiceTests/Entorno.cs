@@ -1,6 +1,5 @@
 using System;
 using System.IO;
-using System.Reflection;
 using Org.BouncyCastle.Asn1.X509;
 using Org.BouncyCastle.Crypto.Generators;
 using Org.BouncyCastle.Crypto.Operators;
@@ -13,8 +12,7 @@ using Org.BouncyCastle.X509;
 namespace SpmInvoiceTests
 {
     /// <summary>
-    /// What every test needs: the test assembly's App.config in force (xunit's -noappdomain keeps
-    /// the runner's), a fresh working folder with the folders the code writes to (the settings'
+    /// What every test needs: a fresh working folder with the folders the code writes to (the settings'
     /// relative folders and, through MONO_IOMAP=all, C:\Torberio-Data\CPE\PDF\ and
     /// C:\users\operador\), and the company's test certificate in the "Certificados" folder.
     /// </summary>
@@ -25,12 +23,6 @@ namespace SpmInvoiceTests
 
         static Entorno()
         {
-            var setup = (AppDomainSetup)typeof(AppDomain).GetProperty("SetupInformationNoCopy", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(AppDomain.CurrentDomain);
-            setup.ConfigurationFile = typeof(Entorno).Assembly.Location + ".config";
-            var manager = typeof(System.Configuration.ConfigurationManager);
-            object system = Activator.CreateInstance(manager.Assembly.GetType("System.Configuration.ClientConfigurationSystem"), true);
-            manager.GetMethod("ChangeConfigurationSystem", BindingFlags.Static | BindingFlags.NonPublic).Invoke(null, new[] { system });
-
             string carpeta = Path.Combine(Path.GetTempPath(), "SpmInvoiceTests");
             if (Directory.Exists(carpeta)) Directory.Delete(carpeta, true);
             foreach (string d in new[] { "txt", "xml", "pdf", "cert", "C:/Torberio-Data/CPE/PDF", "C:/users/operador" })
