@@ -5,6 +5,18 @@ Imports TelviZo.BusinessLogic
 ' manner of Man_Cliente_Edit.
 Partial Public Class ClienteEdit
 
+    Private Sub ClienteEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Inicio()
+    End Sub
+
+    Private Sub ClienteEdit_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        If _Id_Registro = 0 Then
+            Buscar_NroDoc = False
+            txtNroDoc.Focus()
+            Buscar_NroDoc = True
+        End If
+    End Sub
+
     Public Sub Inicio()
         Try
             Buscar_NroDoc = False

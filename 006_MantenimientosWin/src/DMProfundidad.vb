@@ -184,4 +184,147 @@ Partial Public Class DMProfundidad
         InitializeComponent()
     End Sub
 
+    Private Sub DMProfundidad_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        deFechaInicio.EditValue = New Date(Now.Year, Now.Month, 1)
+        deFechaFin.EditValue = Now.Date
+        cboSucursal.Properties.DataSource = Sucursal_BL.Lista_CBCorp2
+        cboMarcas.Properties.DataSource = Marca_BL.Lista_CB(False, False)
+        cboCategoria.Properties.DataSource = FamiliaCategoria_BL.Lista_CB2(False)
+        CargaPlantillas()
+    End Sub
+
+    Private Sub DMProfundidad_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If BackgroundWorker1.IsBusy Then
+            If MessageBox.Show("¿Desea Cancelar la Consulta?", "Salir", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
+                BackgroundWorker1.CancelAsync()
+            Else
+                e.Cancel = True
+            End If
+        End If
+    End Sub
+
+    Private Sub btnBuscar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnBuscar.ItemClick
+        Buscar()
+    End Sub
+
+    Private Sub btnBuscarDatos_Click(sender As Object, e As EventArgs) Handles btnBuscarDatos.Click
+        Buscar()
+    End Sub
+
+    Private Sub btnExportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportar.ItemClick
+        Dim options As New DevExpress.XtraPrinting.XlsxExportOptionsEx()
+        options.ExportType = DevExpress.Export.ExportType.WYSIWYG
+        options.TextExportMode = DevExpress.XtraPrinting.TextExportMode.Value
+        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName.ToString & "_DMProfundidad.xlsx"
+        PivotGridControl1.ExportToXlsx(_fileName, options)
+        AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
+        System.Diagnostics.Process.Start(_fileName)
+    End Sub
+
+    Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Close()
+    End Sub
+
+    Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles cmdSalir.Click
+        Me.Close()
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Try
+            TB = VentasBI_BL.DMProfundidad(fechaIni, fechaFin, Filtro)
+        Catch ex As Exception
+            msg_error = ex.Message
+        End Try
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        btnBuscar.Enabled = True
+        btnBuscarDatos.Enabled = True
+        If msg_error <> "" Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msg_error, My.Resources.problema)
+            msg_error = ""
+        ElseIf Not IsDisposed Then
+            PivotGridControl1.DataSource = TB
+            PivotGridControl1.BestFit()
+        End If
+    End Sub
+
+    ''' <summary>The filters as given SQL over the row of sales (v): branches, brands, categories, season, month, week, product code.</summary>
+    Sub Buscar()
+        If BackgroundWorker1.IsBusy Then Exit Sub
+        fechaIni = deFechaInicio.EditValue
+        fechaFin = deFechaFin.EditValue
+        Filtro = ""
+        If cboSucursal.EditValue <> "" Then Filtro += " and v.idsucursal in (" & cboSucursal.EditValue & ") "
+        If cboMarcas.EditValue <> "" Then Filtro += " and v.codigo_marca in (" & cboMarcas.EditValue & ") "
+        If cboCategoria.EditValue <> "" Then Filtro += " and v.idcategoria in (" & cboCategoria.EditValue & ") "
+        If cboTemporada.Descripcion <> "" Then Filtro += " and v.temporada = '" & Replace(cboTemporada.Descripcion, "'", "''") & "' "
+        If Val(txtMes.EditValue) > 0 Then Filtro += " and v.mes = " & CInt(Val(txtMes.EditValue)) & " "
+        If Val(txtSemana.EditValue) > 0 Then Filtro += " and EXTRACT(WEEK FROM v.fecha_documento) = " & CInt(Val(txtSemana.EditValue)) & " "
+        If txtFiltro.EditValue <> "" Then Filtro += " and v.codigo_producto like '%" & Replace(CStr(txtFiltro.EditValue), "'", "''") & "%' "
+        BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        btnBuscar.Enabled = False
+        btnBuscarDatos.Enabled = False
+        BackgroundWorker1.RunWorkerAsync()
+    End Sub
+
+    Private Sub btnVerPlantillas_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles btnVerPlantillas.LinkClicked
+        Dim frm As New PlantillaXML_Lista
+        frm.VerTodos = True
+        frm.IDTipo = Definiciones.eTipoConsulta.ANALISIS_VENTAS
+        If frm.ShowDialog = DialogResult.OK Then CargaPlantillas()
+    End Sub
+
+    Private Sub btnGuardaPlantilla_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles btnGuardaPlantilla.LinkClicked
+        Try
+            Dim _plantilla As New PlantillaERP_BE
+            _plantilla.IDPlantilla = 0
+            _plantilla.IDTipo = Definiciones.eTipoConsulta.ANALISIS_VENTAS
+            Dim frm As New PlantillaXML_Edit
+            frm.BEPlantillaXML = _plantilla
+            If frm.ShowDialog = DialogResult.OK Then
+                Dim _fileName As String = My.Computer.FileSystem.GetTempFileName & ".xml"
+                PivotGridControl1.SaveLayoutToXml(_fileName)
+                _plantilla.Archivo = System.IO.File.ReadAllText(_fileName)
+                If BLPlantillas.Agregar(_plantilla) Then
+                    AlertControl1.Show(Me, "Grabado", "Se Grabo la Vista Actual", My.Resources.ok)
+                    CargaPlantillas()
+                Else
+                    AlertControl1.Show(Me, "Error", "No se agrego la Vista, reintente", My.Resources.problema)
+                End If
+            End If
+        Catch ex As Exception
+            AlertControl1.Show(Me, "Consulte a Sistemas", ex.Message, My.Resources.problema)
+        End Try
+    End Sub
+
+    Sub CargaPlantillas()
+        Try
+            NavLista2.ItemLinks.Clear()
+            Dim tb As DataTable = BLPlantillas.Lista(Definiciones.eTipoConsulta.ANALISIS_VENTAS, True)
+            For x = 1 To tb.Rows.Count
+                Dim item As New DevExpress.XtraNavBar.NavBarItem
+                item.Caption = " - " & tb.Rows(x - 1).Item("plantilla")
+                item.Tag = tb.Rows(x - 1).Item("idplantilla")
+                item.Name = "navVista_" & x
+                AddHandler item.LinkClicked, AddressOf Mensajebtn
+                NavLista2.ItemLinks.Add(item)
+            Next
+        Catch ex As Exception
+            AlertControl1.Show(Me, "Consulte a Sistemas", ex.Message, My.Resources.problema)
+        End Try
+    End Sub
+
+    Sub Mensajebtn(ByVal sender As Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs)
+        Try
+            Dim item = DirectCast(sender, DevExpress.XtraNavBar.NavBarItem)
+            PivotGridControl1.RestoreLayoutFromXml(BLPlantillas.ObtenerArchivo(CInt(item.Tag)))
+            PivotGridControl1.RefreshData()
+            Text = item.Caption
+            AlertControl1.Show(Me, "Vista Cambiada", "Se cargo la Vista: " & item.Caption, My.Resources.ok)
+        Catch ex As Exception
+            AlertControl1.Show(Me, "Consulte a Sistemas", ex.Message, My.Resources.problema)
+        End Try
+    End Sub
 End Class

@@ -117,7 +117,7 @@ Partial Public Class DepositosGarantiasEdit
         End If
     End Sub
     Sub ingresoCaja()
-        Dim frm As New IngresoCajaDeposito()
+        Dim frm As New IngresoCaja()
         frm.Tipo_movimiento = 1
         frm.ShowDialog()
     End Sub

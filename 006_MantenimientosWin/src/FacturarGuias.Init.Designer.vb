@@ -513,6 +513,28 @@ Partial Class FacturarGuias
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
+        ' Key and text columns of the lookups, as the sibling screens' designers give them.
+        Me.cbFormaPago.Properties.ValueMember = "codigo_forpag"
+        Me.cbFormaPago.Properties.DisplayMember = "forma_pago"
+        Me.cboEmpresas.Properties.ValueMember = "idempresa"
+        Me.cboEmpresas.Properties.DisplayMember = "empresa"
+        Me.cboSeries.Properties.ValueMember = "numero_serie"
+        Me.cboSeries.Properties.DisplayMember = "serie"
+        Me.cbMovimiento.Properties.ValueMember = "idmovimiento"
+        Me.cbMovimiento.Properties.DisplayMember = "movimiento_almacen"
+        Me.cboMotivo.Properties.ValueMember = "codigo_motivo"
+        Me.cboMotivo.Properties.DisplayMember = "motivo"
+        Me.busAlmacen.Properties.ValueMember = "idalmacen"
+        Me.busAlmacen.Properties.DisplayMember = "almacen"
+        Me.cbSerie.Properties.ValueMember = "numero_serie"
+        Me.cbSerie.Properties.DisplayMember = "serie"
+        Me.cbMoneda.Properties.ValueMember = "codigo_moneda"
+        Me.cbMoneda.Properties.DisplayMember = "moneda"
+        Me.cbEmpresa.ValueMember = "idempresa"
+        Me.cbEmpresa.DisplayMember = "empresa"
+        Me.cboOferta.ValueMember = "idoferta"
+        Me.cboOferta.DisplayMember = "oferta"
+        Me.rgDocumentoAlmacen.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("005", "Guia de Remision"), New DevExpress.XtraEditors.Controls.RadioGroupItem("008", "Salida de Mercaderia")})
         Me.ClientSize = New System.Drawing.Size(784, 1920)
         Me.Name = "FacturarGuias"
         Me.Text = "Facturar Guias"

@@ -40,34 +40,47 @@ Partial Public Class Man_Producto_Edit
 
     ''' <summary>Adds the chosen list and price type with the typed price and discount to the price grid.</summary>
     Sub agregarPrecio()
-        If Val(cboListaPrecios.Codigo) = 0 Or Val(cboTipoPrecio.Codigo) = 0 Or Val(txtPrecio.EditValue) = 0 Then
+        If AgregarFilaPrecio(TBListaPrecios, cboListaPrecios, cboTipoPrecio, txtPrecio.EditValue, txtDescuento.EditValue) Then
+            gcPrecios.DataSource = TBListaPrecios
+            gvPrecios.BestFitColumns()
+        Else
             AlertControl1.Show(Me, "Denegado", "Debe elegir la lista, el tipo de precio e ingresar el precio.", "", My.Resources.problema)
-            Exit Sub
         End If
-        For Each r As DataRow In TBListaPrecios.Select("idlista=" & Val(cboListaPrecios.Codigo) & " and idprecio=" & Val(cboTipoPrecio.Codigo))
-            TBListaPrecios.Rows.Remove(r)
-        Next
-        Dim fila As DataRow = TBListaPrecios.NewRow
-        fila("idlista") = Val(cboListaPrecios.Codigo)
-        fila("idprecio") = Val(cboTipoPrecio.Codigo)
-        fila("precio") = Val(txtPrecio.EditValue)
-        fila("porc_descuento") = Val(txtDescuento.EditValue)
-        fila("lista") = cboListaPrecios.Descripcion
-        fila("tipo_precio") = cboTipoPrecio.Descripcion
-        TBListaPrecios.Rows.Add(fila)
-        TBListaPrecios.AcceptChanges()
+    End Sub
+
+    Sub eliminarPrecio()
+        QuitarFilaPrecio(TBListaPrecios, gvPrecios.GetFocusedDataRow)
         gcPrecios.DataSource = TBListaPrecios
         gvPrecios.BestFitColumns()
     End Sub
 
-    Sub eliminarPrecio()
-        If gvPrecios.GetFocusedDataRow Is Nothing Then Exit Sub
-        For Each r As DataRow In TBListaPrecios.Select("idlista=" & gvPrecios.GetFocusedDataRow!idlista & " and idprecio=" & gvPrecios.GetFocusedDataRow!idprecio)
-            TBListaPrecios.Rows.Remove(r)
+    ''' <summary>
+    ''' Puts one price row (list, price type, price, discount) in a product's price table, replacing the
+    ''' row of the same list and type; the other product screens share it. False when a value is missing.
+    ''' </summary>
+    Friend Shared Function AgregarFilaPrecio(ByVal tb As DataTable, ByVal lista As UC_Buscador_Nuevo, ByVal tipo As UC_Buscador_Nuevo, ByVal precio As Object, ByVal descuento As Object) As Boolean
+        If Val(lista.Codigo) = 0 Or Val(tipo.Codigo) = 0 Or Val(precio) = 0 Then Return False
+        For Each r As DataRow In tb.Select("idlista=" & Val(lista.Codigo) & " and idprecio=" & Val(tipo.Codigo))
+            tb.Rows.Remove(r)
         Next
-        TBListaPrecios.AcceptChanges()
-        gcPrecios.DataSource = TBListaPrecios
-        gvPrecios.BestFitColumns()
+        Dim fila As DataRow = tb.NewRow
+        fila("idlista") = Val(lista.Codigo)
+        fila("idprecio") = Val(tipo.Codigo)
+        fila("precio") = Val(precio)
+        fila("porc_descuento") = Val(descuento)
+        fila("lista") = lista.Descripcion
+        fila("tipo_precio") = tipo.Descripcion
+        tb.Rows.Add(fila)
+        tb.AcceptChanges()
+        Return True
+    End Function
+
+    Friend Shared Sub QuitarFilaPrecio(ByVal tb As DataTable, ByVal fila As DataRow)
+        If fila Is Nothing Then Exit Sub
+        For Each r As DataRow In tb.Select("idlista=" & fila!idlista & " and idprecio=" & fila!idprecio)
+            tb.Rows.Remove(r)
+        Next
+        tb.AcceptChanges()
     End Sub
 
     ''' <summary>

@@ -76,4 +76,137 @@ Partial Public Class Movimientos
         MyBase.Dispose(disposing)
     End Sub
 
+    Dim fechaIni, fechaFin As Date
+
+    Private Sub Movimientos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        deFechaInicio.EditValue = New Date(Now.Year, Now.Month, 1)
+        deFechaFin.EditValue = Now.Date
+        cbAlmacen.Properties.DataSource = Almacen_BL.Lista_CB(False, Nothing, 0)
+        cbMoneda.Properties.DataSource = New Moneda_BL().traerMonedas()
+        Cargar_Movimientos()
+    End Sub
+
+    Private Sub rgTipoMovimiento_SelectedIndexChanged(sender As Object, e As EventArgs) Handles rgTipoMovimiento.SelectedIndexChanged
+        Cargar_Movimientos()
+    End Sub
+
+    ''' <summary>Another choice of movements makes the lists shown stale: they are cleared until the next search.</summary>
+    Private Sub cboMovimiento_EditValueChanged(sender As Object, e As EventArgs) Handles cboMovimiento.EditValueChanged
+        gcDocumentos.DataSource = Nothing
+        gcMovimientos.DataSource = Nothing
+        gcDetalle.DataSource = Nothing
+    End Sub
+
+    Private Sub btnActualizar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizar.ItemClick
+        Buscar()
+    End Sub
+
+    Private Sub btnBuscar_Click(sender As Object, e As EventArgs) Handles btnBuscar.Click
+        Buscar()
+    End Sub
+
+    Private Sub btnExportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportar.ItemClick
+        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Movimientos.xlsx"
+        gvMovimientos.ExportToXlsx(_fileName)
+        AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
+        System.Diagnostics.Process.Start(_fileName)
+    End Sub
+
+    Private Sub btnImprimir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImprimir.ItemClick
+        Dim link As New DevExpress.XtraPrinting.PrintableComponentLink(New DevExpress.XtraPrinting.PrintingSystem())
+        link.Component = gcMovimientos
+        link.Landscape = True
+        link.ShowPreview()
+    End Sub
+
+    ''' <summary>Shows the lines of the warehouse document chosen in the documents' list.</summary>
+    Private Sub btnVerDocumento_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVerDocumento.ItemClick
+        If Val(gvDocumentos.GetFocusedRowCellValue("idkardex")) > 0 Then
+            Try
+                gcDetalle.DataSource = Kardex_BL.Listar_Todos_Detalles(gvDocumentos.GetFocusedRowCellValue("idkardex"), 0)
+                gvDetalle.BestFitColumns()
+            Catch ex As Exception
+                AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            End Try
+        Else
+            AlertControl1.Show(Me, "Denegado", "No ha seleccionado ningun registro", "", My.Resources.problema)
+        End If
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Try
+            TB = Kardex_BL.Listar_Todos_Cabecera(0, fechaIni, fechaFin, filtro)
+        Catch ex As Exception
+            msg_error = ex.Message
+        End Try
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Mostrar_Error() Then Exit Sub
+        gcDocumentos.DataSource = TB
+        gvDocumentos.BestFitColumns()
+    End Sub
+
+    Private Sub BackgroundWorker2_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
+        Try
+            TBDet = Kardex_BL.Listar_Movimientos(fechaIni, fechaFin, filtro)
+        Catch ex As Exception
+            msg_error = ex.Message
+        End Try
+    End Sub
+
+    Private Sub BackgroundWorker2_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
+        If Mostrar_Error() Then Exit Sub
+        gcMovimientos.DataSource = TBDet
+        gvMovimientos.BestFitColumns()
+    End Sub
+
+    Sub Cargar_Movimientos()
+        cboMovimiento.Properties.DataSource = Almacen_Movimiento_BL.Lista_CB(rgTipoMovimiento.EditValue)
+        cboMovimiento.EditValue = ""
+    End Sub
+
+    ''' <summary>The documents' list (worker 1) and their lines (worker 2) load together, with the same filter as given SQL over the document (a).</summary>
+    Sub Buscar()
+        If BackgroundWorker1.IsBusy Or BackgroundWorker2.IsBusy Then Exit Sub
+        fechaIni = deFechaInicio.EditValue
+        fechaFin = deFechaFin.EditValue
+        filtro = ""
+        If rgTipoMovimiento.EditValue = "E" Or rgTipoMovimiento.EditValue = "S" Then filtro += " and a.tipo_movimiento = '" & rgTipoMovimiento.EditValue & "' "
+        If cboMovimiento.EditValue <> "" Then filtro += " and a.idmovimiento in (" & cboMovimiento.EditValue & ") "
+        If cbAlmacen.EditValue <> "" Then filtro += " and a.idalmacen in (" & cbAlmacen.EditValue & ") "
+        If txtFiltro.EditValue <> "" Then
+            Dim texto As String = Replace(CStr(txtFiltro.EditValue), "'", "''")
+            Dim producto As String
+            If rgFiltro.EditValue = 1 Then
+                producto = "x.codigo_producto like '%" & texto & "%'"
+            ElseIf rgFiltro.EditValue = 2 Then
+                producto = "p.producto like '%" & texto & "%'"
+            Else
+                producto = "(x.codigo_producto like '%" & texto & "%' or p.producto like '%" & texto & "%')"
+            End If
+            filtro += " and a.idkardex in (select x.idkardex from detalle_kardex x left join producto p on p.codigo_producto = x.codigo_producto where " & producto & ") "
+        End If
+        gcDetalle.DataSource = Nothing
+        BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        btnActualizar.Enabled = False
+        btnBuscar.Enabled = False
+        BackgroundWorker1.RunWorkerAsync()
+        BackgroundWorker2.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>When neither worker runs any more: the buttons come back, and an error of either is shown once.</summary>
+    Function Mostrar_Error() As Boolean
+        If Not BackgroundWorker1.IsBusy And Not BackgroundWorker2.IsBusy Then
+            BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            btnActualizar.Enabled = True
+            btnBuscar.Enabled = True
+        End If
+        If msg_error <> "" Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msg_error, My.Resources.problema)
+            msg_error = ""
+            Return True
+        End If
+        Return False
+    End Function
 End Class

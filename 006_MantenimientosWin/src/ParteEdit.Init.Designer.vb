@@ -549,7 +549,6 @@ Partial Class ParteEdit
         Me.Controls.Add(Me.lblEstablecimientos)
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.cmdSalir)
-        Me.Controls.Add(Me.ContextMenuStrip1)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.lblDireccionEntrega)
         Me.Controls.Add(Me.txtDireccionEntrega)

@@ -496,7 +496,6 @@ Partial Class ParteEditMovInternos
         Me.GridSplitContainer1.Size = New System.Drawing.Size(760, 300)
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.cmdSalir)
-        Me.Controls.Add(Me.ContextMenuStrip1)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.lblDireccionEntrega)
         Me.Controls.Add(Me.txtDireccionEntrega)

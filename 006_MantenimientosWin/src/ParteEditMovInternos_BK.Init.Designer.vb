@@ -354,7 +354,6 @@ Partial Class ParteEditMovInternos_BK
         Me.GridSplitContainer1.Size = New System.Drawing.Size(760, 300)
         Me.Controls.Add(Me.GridControl1)
         Me.Controls.Add(Me.cmdSalir)
-        Me.Controls.Add(Me.ContextMenuStrip1)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.txtNumero_documento)
         Me.Controls.Add(Me.cboSeries)

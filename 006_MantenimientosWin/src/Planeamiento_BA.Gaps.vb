@@ -78,4 +78,62 @@ Partial Public Class Planeamiento_BA
         Next
     End Sub
 
+    ''' <summary>Marcar Todos ticks every line ("ok"); pressed again it clears them.</summary>
+    Private Sub btnMarcar_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMarcar.ItemClick
+        If TBDetalle Is Nothing OrElse Not TBDetalle.Columns.Contains("ok") Then Exit Sub
+        Dim marcar As Boolean = TBDetalle.Select("ok = true").Length < TBDetalle.Select().Length
+        For Each r As DataRow In TBDetalle.Select()
+            r("ok") = marcar
+        Next
+    End Sub
+
+    ''' <summary>Clonar copies the ticked lines as new lines of the plan; Grabar saves them.</summary>
+    Private Sub btnClonar_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClonar.ItemClick
+        If TBDetalle Is Nothing OrElse Not TBDetalle.Columns.Contains("ok") Then Exit Sub
+        For Each r As DataRow In TBDetalle.Select("ok = true")
+            Dim nueva As DataRow = TBDetalle.NewRow()
+            nueva.ItemArray = r.ItemArray
+            nueva("idplan_ba") = 0
+            nueva("ok") = False
+            TBDetalle.Rows.Add(nueva)
+        Next
+    End Sub
+
+    ''' <summary>The phase is approved (07) and its lines are copied into the next phase, which opens (01) and is shown.</summary>
+    Private Sub btnCambiarFase_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCambiarFase.ItemClick
+        If TBDetalle Is Nothing OrElse NroFase >= 4 Then Exit Sub
+        Dim copia As DataTable = TBDetalle.Copy()
+        For Each r As DataRow In copia.Select()
+            r("fase") = NroFase + 1
+        Next
+        BL.CambiarEstadoFase("07", IdPlan.ToString, NroFase.ToString, Nothing)
+        BL.CrearBA(copia, IdPlan, 0)
+        BL.CambiarEstadoFase("01", IdPlan.ToString, (NroFase + 1).ToString, Nothing)
+        MostrarFase(NroFase + 1)
+    End Sub
+
+    ''' <summary>The phase is returned (03), its lines dropped, and the previous phase opens again (01) and is shown.</summary>
+    Private Sub btnRetornarFase_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRetornarFase.ItemClick
+        If TBDetalle Is Nothing OrElse NroFase <= 1 Then Exit Sub
+        For Each r As DataRow In TBDetalle.Select()
+            BL.Eliminar(IdPlan.ToString, r("idplan_ba").ToString)
+        Next
+        BL.CambiarEstadoFase("03", IdPlan.ToString, NroFase.ToString, Nothing)
+        BL.CambiarEstadoFase("01", IdPlan.ToString, (NroFase - 1).ToString, Nothing)
+        MostrarFase(NroFase - 1)
+    End Sub
+
+    Private Sub MostrarFase(ByVal fase As Integer)
+        NroFase = fase
+        TBDetalle = BL.TraerPlanBA(IdPlan, NroFase, 0)
+        gcDetalle.DataSource = TBDetalle.DefaultView
+        gvDetalle.BestFitColumns()
+        etiquetarbtnCambiarFase()
+        AlertControl1.Show(Me, "Actualizacion de Registro", "El plan esta en la fase " & NroFase, "Ok", My.Resources.ok)
+    End Sub
+
+    Private Sub gvDetalle_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles gvDetalle.DoubleClick
+        editar()
+    End Sub
+
 End Class

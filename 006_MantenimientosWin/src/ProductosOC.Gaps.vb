@@ -32,11 +32,24 @@ Partial Public Class ProductosOC
         End Try
     End Sub
 
-    ''' <summary>Worker thread: the lines of the focused history order.</summary>
+    ''' <summary>Worker thread: the lines of the focused order of the tab shown (pending orders get the columns of the entry: ok, recepcionar, porRecepcionar).</summary>
     Sub hilo_inicio()
         msg_error_historico = ""
         Try
-            TBHistoricoDet = Compra_Orden_BL.Listar_Todos_Detalles(CInt(gvCabeceraH.GetFocusedRowCellValue("idorden")))
+            If XtraTabControl1.SelectedTabPage Is XtraTabPage1 Then
+                TBDet = Compra_Orden_BL.Listar_Todos_Detalles(CInt(Val(gvCabecera.GetFocusedRowCellValue("idorden") & "")))
+                TBDet.Columns.Add("ok", GetType(Boolean))
+                TBDet.Columns.Add("recepcionar", GetType(Decimal))
+                TBDet.Columns.Add("porRecepcionar", GetType(Decimal))
+                For Each row As DataRow In TBDet.Rows
+                    row("ok") = False
+                    row("recepcionar") = 0
+                    row("porRecepcionar") = row("cantidad") - row("cantidad_atendida")
+                Next
+                TBDet.AcceptChanges()
+            Else
+                TBHistoricoDet = Compra_Orden_BL.Listar_Todos_Detalles(CInt(gvCabeceraH.GetFocusedRowCellValue("idorden")))
+            End If
         Catch ex As Exception
             msg_error_historico = ex.Message
         End Try
@@ -46,10 +59,38 @@ Partial Public Class ProductosOC
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         If msg_error_historico <> "" Then
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msg_error_historico, My.Resources.problema)
+        ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage1 Then
+            gcDetalle.DataSource = TBDet
+            gvDetalle.BestFitColumns()
         Else
             gcDetalleH.DataSource = TBHistoricoDet
             gvDetalleH.BestFitColumns()
         End If
+    End Sub
+
+    ''' <summary>The period starts on the first of the month; the categories and the pending orders are loaded.</summary>
+    Private Sub ProductosOC_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        deFechaInicio.EditValue = New Date(Now.Year, Now.Month, 1)
+        deFechaFin.EditValue = Now.Date
+        deFechaInicio2.EditValue = deFechaInicio.EditValue
+        deFechaFin2.EditValue = deFechaFin.EditValue
+        cbCategoria.Properties.DataSource = FamiliaCategoria_BL.Lista_CB2(True)
+        actualizar()
+    End Sub
+
+    Private Sub btnBuscar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBuscar.Click
+        actualizar()
+    End Sub
+
+    ''' <summary>As the history grid: the focused order's lines, read on the worker.</summary>
+    Private Sub gcCabecera_Click(ByVal sender As Object, ByVal e As EventArgs) Handles gcCabecera.Click
+        If BackgroundWorker1.IsBusy Then
+            AlertControl1.Show(Me, "Denegado", "Se esta procesando una consulta previa, Espere por favor.", "", My.Resources.problema)
+            Exit Sub
+        End If
+        BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        BackgroundWorker1.RunWorkerAsync()
+        gcDetalle.DataSource = Nothing
     End Sub
 
 End Class

@@ -18,11 +18,11 @@ Partial Public Class ProductosOC_Ventas
         End Try
     End Sub
 
-    ''' <summary>Worker thread: the lines of the focused history order.</summary>
+    ''' <summary>Worker thread: verDetalle reads the lines of the focused order of the tab shown into TBDet.</summary>
     Sub hilo_inicio()
         msg_error_historico = ""
         Try
-            TBHistoricoDet = Compra_Orden_BL.Listar_Todos_Detalles(CInt(gvCabeceraH.GetFocusedRowCellValue("idorden")))
+            verDetalle()
         Catch ex As Exception
             msg_error_historico = ex.Message
         End Try
@@ -32,10 +32,28 @@ Partial Public Class ProductosOC_Ventas
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         If msg_error_historico <> "" Then
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msg_error_historico, My.Resources.problema)
+        ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage1 Then
+            gcDetalle.DataSource = TBDet
+            gvDetalle.BestFitColumns()
         Else
-            gcDetalleH.DataSource = TBHistoricoDet
+            gcDetalleH.DataSource = TBDet
             gvDetalleH.BestFitColumns()
         End If
+    End Sub
+
+    ''' <summary>The period starts on the first of the month; the approved orders still pending are listed.</summary>
+    Private Sub ProductosOC_Ventas_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        deFechaInicio.EditValue = New Date(Now.Year, Now.Month, 1)
+        deFechaFin.EditValue = Now.Date
+        deFechaInicio2.EditValue = deFechaInicio.EditValue
+        deFechaFin2.EditValue = deFechaFin.EditValue
+        Try
+            TBOC = Compra_Orden_BL.Listar_Todos_Cabecera(deFechaInicio.EditValue, deFechaFin.EditValue, "a.flag_aprobado='S' AND a.codigo_estado NOT IN ('05','10')")
+            gcCabecera.DataSource = TBOC
+            gvCabecera.BestFitColumns()
+        Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        End Try
     End Sub
 
 End Class

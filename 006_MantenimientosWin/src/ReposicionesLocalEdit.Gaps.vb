@@ -89,4 +89,23 @@ Partial Public Class ReposicionesLocalEdit
         End Try
     End Sub
 
+    Private Sub chkCorner_CheckedChanged(sender As Object, e As EventArgs) Handles chkCorner.CheckedChanged
+        ' As ReposicionesTipoEdit: a corner belongs to a person; a shop to a branch and its warehouse.
+        If chkCorner.EditValue = "S" Then
+            cboPersona.Enabled = True
+            cboSucursales.Enabled = False
+            cboAlmacen.Enabled = False
+        Else
+            cboPersona.Enabled = False
+            cboSucursales.Enabled = True
+            cboAlmacen.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cboSucursales_Actualizado(Valor As String) Handles cboSucursales.Actualizado
+        ' The warehouse finder lists only the chosen branch's warehouses.
+        cboAlmacen.Limpiar()
+        cboAlmacen.Filtro = "idsucursal=" & Val(cboSucursales.Codigo)
+    End Sub
+
 End Class

@@ -106,4 +106,76 @@ Partial Public Class Tran_Compensacion
         InitializeComponent()
     End Sub
 
+    Private Sub Tran_Compensacion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        deFechaInicio.EditValue = New Date(Now.Year, Now.Month, 1)
+        deFechaFin.EditValue = Now.Date
+        Actualizar()
+    End Sub
+
+    Private Sub Tran_Compensacion_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If BackgroundWorker2.IsBusy Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando la contabilizacion, espere a que termine", "error", My.Resources.problema)
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub btnNuevo_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnNuevo.ItemClick
+        Abrir(0)
+    End Sub
+
+    Private Sub btnEditar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnEditar.ItemClick
+        If Val(BandedGridView2.GetFocusedRowCellValue("idcompensacion")) > 0 Then
+            Abrir(CInt(BandedGridView2.GetFocusedRowCellValue("idcompensacion")))
+        Else
+            AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
+        End If
+    End Sub
+
+    Private Sub btnActualizar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnActualizar.ItemClick
+        Actualizar()
+    End Sub
+
+    Private Sub btnBuscar_Click(sender As Object, e As EventArgs) Handles btnBuscar.Click
+        Actualizar()
+    End Sub
+
+    Private Sub btnContabilizar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnContabilizar.ItemClick
+        Contabilizar()
+    End Sub
+
+    Private Sub btnCambiarPeriodo_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnCambiarPeriodo.ItemClick
+        Cambiar_Periodo()
+    End Sub
+
+    Private Sub btnExportar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnExportar.ItemClick
+        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Compensaciones.xlsx"
+        GridControl1.ExportToXlsx(_fileName)
+        AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
+        System.Diagnostics.Process.Start(_fileName)
+    End Sub
+
+    Private Sub btnSalir_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Close()
+    End Sub
+
+    Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles cmdSalir.Click
+        Me.Close()
+    End Sub
+
+    Private Sub BackgroundWorker2_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker2.DoWork
+        Contabilizar_Inicio()
+    End Sub
+
+    Private Sub BackgroundWorker2_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
+        Contabilizar_Fin()
+    End Sub
+
+    ''' <summary>The edit screen of the compensation (0: a new one), which reloads this list when it saves.</summary>
+    Sub Abrir(ByVal IdCompensacion As Integer)
+        Dim frm As New Tran_Compensacion_Edit
+        frm.Id_Registro = IdCompensacion
+        frm.Padre = Me
+        frm.MdiParent = Me.MdiParent
+        frm.Show()
+    End Sub
 End Class

@@ -24,4 +24,68 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar
         InitializeComponent()
     End Sub
 
+    Private Sub Tran_Documento_Letra_X_Cobrar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        deFechaInicio.EditValue = New Date(Now.Year, Now.Month, 1)
+        deFechaFin.EditValue = Now.Date
+        Buscar()
+    End Sub
+
+    Private Sub Tran_Documento_Letra_X_Cobrar_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If BackgroundWorker1.IsBusy Or BackgroundWorker2.IsBusy Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una operacion previa, espere a que termine", "error", My.Resources.problema)
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub btnActualizar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizar.ItemClick
+        Buscar()
+    End Sub
+
+    Private Sub btnBuscar_Click(sender As Object, e As EventArgs) Handles btnBuscar.Click
+        Buscar()
+    End Sub
+
+    Private Sub btnNuevo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNuevo.ItemClick
+        Abrir(0)
+    End Sub
+
+    Private Sub btnEditar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEditar.ItemClick
+        If Val(BandedGridView1.GetFocusedRowCellValue("idcredito")) > 0 Then
+            Abrir(CInt(BandedGridView1.GetFocusedRowCellValue("idcredito")))
+        Else
+            AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
+        End If
+    End Sub
+
+    Private Sub btnExportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportar.ItemClick
+        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Letras_X_Cobrar.xlsx"
+        GridControl1.ExportToXlsx(_fileName)
+        AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
+        System.Diagnostics.Process.Start(_fileName)
+    End Sub
+
+    Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Close()
+    End Sub
+
+    Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles cmdSalir.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>The bills of the dates on screen.</summary>
+    Sub Buscar()
+        fechaIni = deFechaInicio.EditValue
+        fechaFin = deFechaFin.EditValue
+        Actualizar()
+    End Sub
+
+    ''' <summary>The bill's screen (0: a new one), which reloads this list when it saves.</summary>
+    Sub Abrir(ByVal IdCredito As Integer)
+        Dim frm As New Tran_Documento_Letra_X_Cobrar_Edit
+        frm.Id_Registro = IdCredito
+        frm.Padre = Me
+        frm.Tag = "REGISTRO-LETRAS-X-COBRAR-" & IdCredito
+        frm.MdiParent = Me.MdiParent
+        frm.Show()
+    End Sub
 End Class

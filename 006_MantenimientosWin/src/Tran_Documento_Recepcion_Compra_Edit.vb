@@ -221,4 +221,48 @@ Partial Public Class Tran_Documento_Recepcion_Compra_Edit
             _Id_Registro = value
         End Set
     End Property
+
+    Private Sub Tran_Documento_Recepcion_Compra_Edit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Inicio()
+    End Sub
+
+    Private Sub btnGrabar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGrabar.ItemClick
+        Grabar()
+    End Sub
+
+    Private Sub btnProcesar_Click(sender As Object, e As EventArgs) Handles btnProcesar.Click
+        Procesar()
+    End Sub
+
+    Private Sub btnRechazar_Click(sender As Object, e As EventArgs) Handles btnRechazar.Click
+        Rechazar()
+    End Sub
+
+    Private Sub btnExtornar_Click(sender As Object, e As EventArgs) Handles btnExtornar.Click
+        Extornar()
+    End Sub
+
+    Private Sub btnReEnviar_Click(sender As Object, e As EventArgs) Handles btnReEnviar.Click
+        ReEnviar()
+    End Sub
+
+    Private Sub btnProveedor_Click(sender As Object, e As EventArgs) Handles btnProveedor.Click
+        Proveedor()
+    End Sub
+
+    Private Sub btnImprimir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImprimir.ItemClick
+        Imprimir()
+    End Sub
+
+    Private Sub btnVerAsiento_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVerAsiento.ItemClick
+        Ver_Asiento()
+    End Sub
+
+    Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Close()
+    End Sub
+
+    Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles cmdSalir.Click
+        Me.Close()
+    End Sub
 End Class

@@ -110,4 +110,91 @@ Partial Public Class Tran_Liquidacion
     ''' </summary>
     Dim Anio, Mes As Integer
 
+    Private Sub Tran_Liquidacion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        deFechaInicio.EditValue = New Date(Now.Year, Now.Month, 1)
+        deFechaFin.EditValue = Now.Date
+        Actualizar()
+    End Sub
+
+    Private Sub Tran_Liquidacion_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If BackgroundWorker1.IsBusy Then
+            If MessageBox.Show("¿Desea Cancelar la Consulta?", "Salir", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
+                BackgroundWorker1.CancelAsync()
+            Else
+                e.Cancel = True
+            End If
+        End If
+    End Sub
+
+    Private Sub btnNuevo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNuevo.ItemClick
+        Abrir(0)
+    End Sub
+
+    Private Sub btnEditar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEditar.ItemClick
+        If Val(BandedGridView2.GetFocusedRowCellValue("idliquidacion")) > 0 Then
+            Abrir(CInt(BandedGridView2.GetFocusedRowCellValue("idliquidacion")))
+        Else
+            AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
+        End If
+    End Sub
+
+    Private Sub btnActualizar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizar.ItemClick
+        Actualizar()
+    End Sub
+
+    Private Sub btnBuscar_Click(sender As Object, e As EventArgs) Handles btnBuscar.Click
+        Actualizar()
+    End Sub
+
+    Private Sub btnExportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportar.ItemClick
+        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Liquidaciones.xlsx"
+        GridControl1.ExportToXlsx(_fileName)
+        AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
+        System.Diagnostics.Process.Start(_fileName)
+    End Sub
+
+    Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Close()
+    End Sub
+
+    Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles cmdSalir.Click
+        Me.Close()
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Try
+            TB = TelviZo.BusinessLogic.Liquidacion_BL.Listar_Todos(deFechaInicio.EditValue, deFechaFin.EditValue)
+        Catch ex As Exception
+            Msje_Error = ex.Message
+        End Try
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        btnActualizar.Enabled = True
+        btnBuscar.Enabled = True
+        If Msje_Error <> "" Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", Msje_Error, My.Resources.problema)
+            Msje_Error = ""
+        ElseIf Not IsDisposed Then
+            GridControl1.DataSource = TB
+            BandedGridView2.BestFitColumns()
+        End If
+    End Sub
+
+    ''' <summary>Reloads the settlements between the two dates of the screen.</summary>
+    Public Sub Actualizar()
+        If BackgroundWorker1.IsBusy Then Exit Sub
+        BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        btnActualizar.Enabled = False
+        btnBuscar.Enabled = False
+        BackgroundWorker1.RunWorkerAsync()
+    End Sub
+
+    Sub Abrir(ByVal IdLiquidacion As Integer)
+        Dim frm As New Tran_Liquidacion_Edit
+        frm.Id_Registro = IdLiquidacion
+        frm.MdiParent = Me.MdiParent
+        frm.Show()
+    End Sub
 End Class

@@ -134,4 +134,136 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_No_Registrado
             _Tipo_Persona = value
         End Set
     End Property
+
+    Private Sub Tran_Movimiento_Cuenta_Banco_No_Registrado_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Inicio()
+    End Sub
+
+    Private Sub btnGrabar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGrabar.ItemClick
+        Grabar()
+    End Sub
+
+    Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
+        Me.Tag = "0"
+        Me.Close()
+    End Sub
+
+    Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles cmdSalir.Click
+        Me.Tag = "0"
+        Me.Close()
+    End Sub
+
+    Private Sub btnModo_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPartida.CheckedChanged, btnConcepto.CheckedChanged, btnCuenta.CheckedChanged
+        Validar()
+    End Sub
+
+    Private Sub cbTipoAuxiliar_EditValueChanged(sender As Object, e As EventArgs) Handles cbTipoAuxiliar.EditValueChanged
+        busAuxiliar.TipoBusqueda = General.eBusqueda_Nuevo.Auxiliar
+        busAuxiliar.Filtro = "ISNULL(a.flag_multiple,'N')<>'S' AND a.tipo_persona='" & cbTipoAuxiliar.EditValue & "'"
+        busAuxiliar.Codigo = ""
+    End Sub
+
+    Private Sub busGeneral_Actualizado(Valor As String) Handles busGeneral.Actualizado
+        If busGeneral.Codigo <> "" AndAlso Trim(txtGlosa.Text) = "" Then txtGlosa.EditValue = busGeneral.Descripcion
+    End Sub
+
+    ''' <summary>What busGeneral looks up: an item of the movement's kind, a concept, or a last-level account of the year.</summary>
+    Sub Validar()
+        If btnPartida.Checked Then
+            busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Partida
+            busGeneral.Filtro = "a.tipo='" & If(_Ingreso_Egreso = "I", "I", "E") & "'"
+        ElseIf btnConcepto.Checked Then
+            busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Concepto
+            busGeneral.Filtro = ""
+        Else
+            busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Cuenta
+            busGeneral.Filtro = "a.anio='" & If(_BE.Fecha_Emision.Year > 1, _BE.Fecha_Emision.Year, Now.Year) & "' AND ISNULL(a.flag_automatico,'N')<>'S' AND a.flag_ultimonivel='S'"
+        End If
+    End Sub
+
+    ''' <summary>Shows the line given in BE (an account, item or concept already set), or a new line for the person of the movement.</summary>
+    Sub Inicio()
+        Try
+            cbTipoAuxiliar.Properties.DataSource = TelviZo.BusinessLogic.Varios_BL.Lista_CB_Tipo_Persona()
+            If _BE.Cuenta <> "" Or _BE.Partida <> "" Or _BE.Codigo_Concepto <> 0 Then
+                If _BE.Cuenta <> "" Then
+                    btnCuenta.Checked = True
+                    Validar()
+                    busGeneral.Codigo = _BE.Cuenta
+                ElseIf _BE.Partida <> "" Then
+                    btnPartida.Checked = True
+                    Validar()
+                    busGeneral.Codigo = _BE.Partida
+                Else
+                    btnConcepto.Checked = True
+                    Validar()
+                    busGeneral.Codigo = CStr(_BE.Codigo_Concepto)
+                End If
+                txtGlosa.EditValue = _BE.Glosa
+                cbTipoAuxiliar.EditValue = _BE.Tipo_Persona
+                busAuxiliar.Codigo = CStr(_BE.IdPersona)
+                txtAnalitico.EditValue = _BE.Analitico_Contable
+                busCentroCostos.Codigo = _BE.Centro_Costo
+                busDocumento.Codigo = _BE.Codigo_Documento
+                txtDocumento.EditValue = _BE.Documento
+                txtImporte.EditValue = Math.Abs(_BE.Importe)
+                rgDebeHaber.EditValue = _BE.DH
+                If _BE.Fecha_Emision.Year > 1 Then deFechaEmision.EditValue = _BE.Fecha_Emision
+                If _BE.Fecha_Vence.Year > 1 Then deFechaVenc.EditValue = _BE.Fecha_Vence
+                busAnexo.Codigo = CStr(_BE.IdAnexo)
+            Else
+                Validar()
+                cbTipoAuxiliar.EditValue = _Tipo_Persona
+                busAuxiliar.Codigo = CStr(_IdPersona)
+                txtGlosa.EditValue = _Glosa
+                deFechaEmision.EditValue = If(_Fecha.Year > 1, _Fecha, Now.Date)
+                If _Ingreso_Egreso = "I" Then rgDebeHaber.EditValue = "H"
+            End If
+        Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        End Try
+    End Sub
+
+    ''' <summary>Writes the line back into BE and closes with Tag "1", which the movement's screen reads.</summary>
+    Sub Grabar()
+        If busGeneral.Codigo = "" Then
+            AlertControl1.Show(Me, "Proceso denegado", "Debe elegir una cuenta, partida o concepto", "", My.Resources.problema)
+            busGeneral.Focus()
+            Exit Sub
+        End If
+        If Val(txtImporte.EditValue) = 0 Then
+            AlertControl1.Show(Me, "Proceso denegado", "Debe ingresar el importe", "", My.Resources.problema)
+            txtImporte.Focus()
+            Exit Sub
+        End If
+        _BE.Cuenta = "" : _BE.Partida = "" : _BE.Codigo_Concepto = 0
+        _BE.Cuenta_Nombre = "" : _BE.Partida_Nombre = "" : _BE.Concepto_Nombre = ""
+        If busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Cuenta Then
+            _BE.Cuenta = busGeneral.Codigo
+            _BE.Cuenta_Nombre = busGeneral.Descripcion
+        ElseIf busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Partida Then
+            _BE.Partida = busGeneral.Codigo
+            _BE.Partida_Nombre = busGeneral.Descripcion
+        Else
+            _BE.Codigo_Concepto = CInt(Val(busGeneral.Codigo))
+            _BE.Concepto_Nombre = busGeneral.Descripcion
+        End If
+        _BE.Glosa = txtGlosa.EditValue
+        _BE.Tipo_Persona = Val(cbTipoAuxiliar.EditValue)
+        _BE.IdPersona = Val(busAuxiliar.Codigo)
+        _BE.Persona = busAuxiliar.Descripcion
+        _BE.Analitico_Contable = txtAnalitico.EditValue
+        _BE.Centro_Costo = busCentroCostos.Codigo
+        _BE.Codigo_Documento = busDocumento.Codigo
+        _BE.Documento = txtDocumento.EditValue
+        _BE.Doc = busDocumento.Descripcion
+        _BE.Importe = Math.Abs(CDec(txtImporte.EditValue))
+        _BE.DH = rgDebeHaber.EditValue
+        If Not IsNothing(deFechaEmision.EditValue) Then _BE.Fecha_Emision = deFechaEmision.EditValue
+        If Not IsNothing(deFechaVenc.EditValue) Then _BE.Fecha_Vence = deFechaVenc.EditValue
+        _BE.IdAnexo = Val(busAnexo.Codigo)
+        _BE.Anexo = busAnexo.Descripcion
+        Me.Tag = "1"
+        Me.Close()
+    End Sub
 End Class

@@ -331,7 +331,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             Tabla_FPV.AcceptChanges()
 
 
-            Dim objForma_Pago_Edit As New VentaRapidaRetailFormaPagoLocal
+            Dim objForma_Pago_Edit As New VentaRapidaRetailFormaPago
 
             objForma_Pago_Edit.Cambiar_FPV = _Cambiar_FPV
             objForma_Pago_Edit.Flag_Venta_Rapida = False

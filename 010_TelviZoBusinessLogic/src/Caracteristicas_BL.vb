@@ -15,7 +15,8 @@ Public Class Caracteristicas_BL
     End Function
 
     Public Function traerItemsPorCaracteristica(ByVal IdCaracteristica As Object) As DataTable
-        Return Datos.Tabla(Items & " WHERE i.idcaracteristica = @c ORDER BY i.item", "@c", CInt(Val(If(IdCaracteristica, 0))))
+        ' ok: the tick the colour and size grids of the product screens give each item, unticked at first.
+        Return Datos.Tabla("SELECT t.*, FALSE AS ok FROM (" & Items & " WHERE i.idcaracteristica = @c) t ORDER BY t.item", "@c", CInt(Val(If(IdCaracteristica, 0))))
     End Function
 
     ''' <summary>The active items of the characteristic, few columns (iditem, item).</summary>

@@ -49,6 +49,22 @@ Public Class DescuentosPreferenciales_BL
                            "WHERE d.idpersona = @p ORDER BY c.caracteristica, i.item", "@p", CInt(Val(If(IdPersona, 0))))
     End Function
 
+    ''' <summary>The customer's active preferential discount, one row per level (tipo, marca, categoria, caracteristica, item, porc_descuento):
+    ''' the general percentage, or per brand and per brand and category when flag_por_tienda is 'S'; then the excluded items.</summary>
+    Public Function traerDetallePorCliente(ByVal IdPersona As Object) As DataTable
+        Return Datos.Tabla("SELECT 1 AS orden, CAST('GENERAL' AS varchar(30)) AS tipo, CAST(NULL AS varchar(100)) AS marca, CAST(NULL AS varchar(100)) AS categoria, " &
+                           "CAST(NULL AS varchar(100)) AS caracteristica, CAST(NULL AS varchar(100)) AS item, d.porc_descuento FROM descuento_preferencial d " &
+                           "WHERE d.idpersona = @p AND d.codigo_estado <> '05' AND COALESCE(d.flag_por_tienda, 'N') <> 'S' " &
+                           "UNION ALL SELECT 2, 'MARCA', m.marca, NULL, NULL, NULL, x.porc_descuento FROM descuento_preferencial d JOIN descuento_preferencial_marca x " &
+                           "ON x.idpersona = d.idpersona LEFT JOIN marca m ON m.codigo_marca = x.codigo_marca WHERE d.idpersona = @p AND d.codigo_estado <> '05' AND d.flag_por_tienda = 'S' " &
+                           "UNION ALL SELECT 3, 'MARCA Y CATEGORIA', m.marca, c.categoria, NULL, NULL, x.porc_descuento FROM descuento_preferencial d JOIN descuento_preferencial_categoria x " &
+                           "ON x.idpersona = d.idpersona LEFT JOIN marca m ON m.codigo_marca = x.codigo_marca LEFT JOIN familia_categoria c ON c.idcategoria = x.idcategoria " &
+                           "WHERE d.idpersona = @p AND d.codigo_estado <> '05' AND d.flag_por_tienda = 'S' " &
+                           "UNION ALL SELECT 4, 'EXCLUIDO', NULL, NULL, ca.caracteristica, i.item, 0 FROM descuento_preferencial d JOIN descuento_preferencial_item x " &
+                           "ON x.idpersona = d.idpersona LEFT JOIN caracteristica ca ON ca.idcaracteristica = x.idcaracteristica LEFT JOIN caracteristica_item i ON i.iditem = x.iditem " &
+                           "WHERE d.idpersona = @p AND d.codigo_estado <> '05' ORDER BY orden, marca, categoria, caracteristica, item", "@p", CInt(Val(If(IdPersona, 0))))
+    End Function
+
     Public Function nuevo(ByVal BE As DescuentosPreferenciales_BE) As Boolean
         Return Grabar(BE, True)
     End Function

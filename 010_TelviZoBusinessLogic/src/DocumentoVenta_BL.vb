@@ -26,7 +26,7 @@ Public Class DocumentoVenta_BL
         "d.costo_unitario AS costo_movimientod, CAST(0 AS numeric(18,4)) AS stock, CAST(NULL AS timestamp) AS stock_fecha " &
         "FROM detalle_documento d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto"
 
-    Friend Const Movimientos As String = "SELECT m.idtransaccion, m.idtransaccion AS codigo_movimiento_caja, m.secuencia_movimiento, m.fecha, m.codigo_forma_pagoventa, f.forma_pagoventa, " &
+    Friend Const Movimientos As String = "SELECT m.idtransaccion, m.idtransaccion AS codigo_movimiento_caja, m.secuencia_movimiento, m.secuencia_movimiento AS movimiento, m.fecha, m.codigo_forma_pagoventa, f.forma_pagoventa, " &
         "f.abreviado, f.cuenta, m.codigo_moneda, m.tipo_cambio, m.importe_total AS importe, m.importe_total, m.importe_mn, m.importe_me, m.codigo_ap AS Codigo_AP, m.codigo_banco, " &
         "m.cuenta_banco, m.nc_documento, m.nc_fecha, m.importe_total AS nc_importe_total, m.nc_saldo, m.nc_saldo AS nc_diferencia, m.nc_origen, m.codigo_movimiento_caja_ref, " &
         "m.codigo_transaccion_ref, m.flag_nc_otro_pos, m.gift_card, m.importe_total AS gift_importe_total, m.gift_saldo, m.gift_saldo AS gift_diferencia, m.gift_fecha, " &

@@ -47,6 +47,13 @@ Public Class Documento_BL
     End Function
 
     Public Shared Function Nuevo(ByVal BE As Documento_BE) As Boolean
+        If String.IsNullOrEmpty(BE.Codigo_Documento) Then ' a new type takes the next two-digit code
+            Dim n = 0
+            For Each r As DataRow In Datos.Tabla("SELECT codigo_documento FROM documento").Rows
+                n = Math.Max(n, CInt(Val(CStr(r(0)))))
+            Next
+            BE.Codigo_Documento = (n + 1).ToString("00")
+        End If
         BE.IdAuditoria = Datos.Auditar(BE.IdAuditoria, "CREACION")
         Return Datos.Ejecutar("INSERT INTO documento (" & Columnas & ") VALUES (" & Parametros() & ")", Datos.DeBE(BE, "@Codigo_Estado", If(BE.Codigo_Estado, "01"))) > 0
     End Function

@@ -64,10 +64,11 @@ Public Class Documento_Caja_BL
         Return Datos.Tabla(DocumentoVenta_BL.Cabecera & " WHERE c.flag_enviado = 'N' AND c.codigo_estado <> '05' ORDER BY c.idtransaccion")
     End Function
 
-    ''' <summary>The documents of the type between the dates that carry the product ("" any).</summary>
+    ''' <summary>The documents of the type between the dates that carry the product ("" any), the manual flag also as flag_pos_manual.</summary>
     Public Shared Function ListaCabecera_Documento(ByVal Codigo_Producto As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal Codigo_Documento As Object) As DataTable
-        Return Datos.Tabla(DocumentoVenta_BL.Cabecera & " WHERE c.fecha_documento >= @d AND c.fecha_documento < @h AND (@doc = '' OR c.codigo_documento = @doc) " &
-                           "AND (@p = '' OR EXISTS (SELECT 1 FROM detalle_documento l WHERE l.idtransaccion = c.idtransaccion AND l.codigo_producto = @p)) ORDER BY c.fecha_documento",
+        Return Datos.Tabla("SELECT c.*, c.flag_docmanual AS flag_pos_manual FROM (" & DocumentoVenta_BL.Cabecera & " WHERE c.fecha_documento >= @d AND c.fecha_documento < @h " &
+                           "AND (@doc = '' OR c.codigo_documento = @doc) AND (@p = '' OR EXISTS (SELECT 1 FROM detalle_documento l WHERE l.idtransaccion = c.idtransaccion " &
+                           "AND l.codigo_producto = @p))) c ORDER BY c.fecha_documento",
                            "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1), "@doc", CStr(If(Codigo_Documento, "")), "@p", CStr(If(Codigo_Producto, "")))
     End Function
 

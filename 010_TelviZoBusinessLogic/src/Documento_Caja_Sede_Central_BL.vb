@@ -23,7 +23,8 @@ Public Class Documento_Caja_Sede_Central_BL
     End Function
 
     Public Shared Function ListaCabecera_Documento(ByVal Codigo_Documento As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal Conexion As Object) As DataTable
-        Return Datos.Tabla(Cabecera & " WHERE c.codigo_documento = @doc AND c.fecha_documento >= @d AND c.fecha_documento < @h ORDER BY c.fecha_documento",
+        Return Datos.Tabla("SELECT c.*, c.codigo_transaccion AS idtransaccion FROM (" & Cabecera & " WHERE c.codigo_documento = @doc AND c.fecha_documento >= @d " &
+                           "AND c.fecha_documento < @h) c ORDER BY c.fecha_documento",
                            "@doc", CStr(If(Codigo_Documento, "")), "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1))
     End Function
 

@@ -64,7 +64,8 @@ Public Class Documento_Transaccion_BL
     Public Shared Function Listar_Todos_Detalles(ByVal IdTransaccion As Object) As DataTable
         Return Datos.Tabla("SELECT a.idtransaccion, a.secuencia, a.codigo_producto, COALESCE(a.producto, p.producto) AS producto, p.codigo_unimed, a.cantidad, a.cantidad_regalo, " &
                            "a.precio_unitario, a.porcentaje_descuento AS porc_descuento, a.importe_descuento AS descuento, a.importe_subtotal, a.importe_impuesto, a.importe_total, " &
-                           "a.flag_inafecto, a.costo_unitario FROM detalle_documento a LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto WHERE a.idtransaccion = @id ORDER BY a.secuencia",
+                           "a.flag_inafecto, a.costo_unitario, a.idtransaccion_percepcion, r.documento, r.fecha_documento, a.porc_percepcion, a.importe_percepcion FROM detalle_documento a " &
+                           "LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto LEFT JOIN cabecera_documento r ON r.idtransaccion = a.idtransaccion_percepcion WHERE a.idtransaccion = @id ORDER BY a.secuencia",
                            "@id", CInt(Val(If(IdTransaccion, 0))))
     End Function
 
@@ -178,8 +179,9 @@ Public Class Documento_Transaccion_BL
             For Each d In BE.Detalles
                 s += 1
                 l.Ejecutar("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, cantidad_regalo, precio_unitario, porcentaje_descuento, " &
-                    "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto, idpedido) VALUES (@id, @s, @Codigo_Producto, @Producto, @Cantidad, @Cantidad_Regalo, " &
-                    "@Precio_Unitario, @Porc_Descuento, @Descuento, @Importe_SubTotal, @Importe_Impuesto, @Importe_Total, COALESCE(@Flag_Inafecto, 'N'), @idpedido)", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
+                    "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto, idpedido, idtransaccion_percepcion, porc_percepcion, importe_percepcion) VALUES (@id, @s, " &
+                    "@Codigo_Producto, @Producto, @Cantidad, @Cantidad_Regalo, @Precio_Unitario, @Porc_Descuento, @Descuento, @Importe_SubTotal, @Importe_Impuesto, @Importe_Total, " &
+                    "COALESCE(@Flag_Inafecto, 'N'), @idpedido, @idtransaccion_percepcion, @Porc_Percepcion, @Importe_Percepcion)", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
             Next
             ' The order's lines invoiced are served: the document points at its order.
             Servir(l, BE.IdTransaccion, 1)

@@ -249,6 +249,22 @@ Public Class Kardex_BL
                            "@a", Id(IdAlmacen), "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
     End Function
 
+    ''' <summary>The lines of the documents between the dates (Movimientos screen): movement, product, warehouses, entries and exits with their cost;
+    ''' Filtro is given SQL over the document (alias a) and the line (d).</summary>
+    Public Shared Function Listar_Movimientos(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idkardex, a.idmovimiento, m.movimiento_almacen AS movimiento, a.tipo_movimiento, d.codigo_producto, p.producto, d.codigo_unimed AS unidad_medida, " &
+            "d.cantidad, d.cantidad * d.costo_movimiento AS costo_soles, d.cantidad * d.costo_movimientod AS costo_dolares, p.categoria, p.linea, p.sublinea, p.codigo_padre, " &
+            "a.tipo_cambio_almacen AS tipo_cambio, CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, al.almacen, " &
+            "CASE WHEN a.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS entradas, CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS salidas, " &
+            "CASE WHEN a.tipo_movimiento = 'E' THEN d.cantidad * d.costo_movimiento ELSE 0 END AS costo_entrada, " &
+            "CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad * d.costo_movimiento ELSE 0 END AS costo_salida, ad.almacen AS almacen_destino, ao.almacen AS almacen_origen, " &
+            "a.fecha, a.numero_documento_factura AS referencia, a.glosa FROM kardex a INNER JOIN detalle_kardex d ON d.idkardex = a.idkardex " &
+            "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen ad ON ad.idalmacen = a.idalmacen_destino " &
+            "LEFT JOIN almacen ao ON ao.idalmacen = a.idalmacen_origen LEFT JOIN almacen_movimiento m ON m.idmovimiento = a.idmovimiento " &
+            "WHERE a.codigo_estado <> '05' AND a.fecha >= @d AND a.fecha < @h" & Datos.Filtro(Filtro) & " ORDER BY a.fecha, a.idkardex, d.secuencia",
+            "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
+    End Function
+
     ''' <summary>The same list for the documents other systems print (guides): their external folio and print flag.</summary>
     Public Shared Function Listar_Todos_Cabecera_Externo(ByVal IdAlmacen As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
         Return Listar_Todos_Cabecera(IdAlmacen, Desde, Hasta, Filtro)

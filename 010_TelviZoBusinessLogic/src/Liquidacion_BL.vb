@@ -4,6 +4,20 @@ Imports System.Collections.Generic
 ''' liquidacion_detalle), tied to the voucher that records it.</summary>
 Public Class Liquidacion_BL
 
+    ''' <summary>Settlements dated between the two days, with the person, amounts in soles and dollars, the project, the voucher's number
+    ''' (comprobante) and the state's name, as the grid of Tran_Liquidacion shows them.</summary>
+    Public Shared Function Listar_Todos(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
+        Return Datos.Tabla("SELECT a.idliquidacion, a.fecha, a.idpersona, p.persona, a.glosa, a.codigo_moneda, a.tipo_cambio, a.importe, " &
+            "CASE WHEN a.codigo_moneda = '02' THEN a.importe * a.tipo_cambio ELSE a.importe END AS importe_soles, " &
+            "CASE WHEN a.codigo_moneda = '02' THEN a.importe ELSE a.importe / NULLIF(a.tipo_cambio, 0) END AS importe_dolares, " &
+            "pr.proyecto, a.idvoucher, v.voucher, v.idauditoria AS idauditoria_vou, " &
+            "v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, " &
+            "a.codigo_estado, COALESCE(e.estado, a.codigo_estado) AS estado, a.idauditoria FROM liquidacion a " &
+            "LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto LEFT JOIN voucher v ON v.idvoucher = a.idvoucher " &
+            "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE a.fecha >= @fi AND a.fecha < @ff ORDER BY a.fecha, a.idliquidacion",
+            "@fi", CDate(FechaIni).Date, "@ff", CDate(FechaFin).Date.AddDays(1))
+    End Function
+
     Public Shared Function Listar_Todos_Detalles(ByVal IdLiquidacion As Object) As DataTable
         Return Datos.Tabla("SELECT d.*, d.cuenta AS codigo, d.cuenta_nombre AS descripcion, d.dh AS tipo FROM liquidacion_detalle d WHERE d.idliquidacion = @id ORDER BY d.liquidacion_item",
                            "@id", FilasCompras.Id(IdLiquidacion))

@@ -8,6 +8,32 @@ Public Class Liquidaciones_BL
             Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_inicio") & " ORDER BY a.idliquidacion DESC", "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
+    ''' <summary>The liquidation period with that id (LiquidacionesEdit); an empty entity when there is none.</summary>
+    Public Function traerPorId(ByVal IdLiquidacion As Object) As Liquidaciones_BE
+        Return If(Datos.Obtener(Of Liquidaciones_BE)("SELECT idliquidacion, descripcion, abreviado, fecha_inicio, fecha_fin, codigo_estado, idauditoria FROM liquidacion_consignacion " &
+                  "WHERE idliquidacion = @id", "@id", CInt(Val(If(IdLiquidacion, 0)))), New Liquidaciones_BE)
+    End Function
+
+    ''' <summary>Inserts the period (numbered after the company's last one); returns its id.</summary>
+    Public Function nuevo(ByVal BE As Liquidaciones_BE) As Integer
+        BE.idauditoria = Datos.Auditar(0, "CREACION")
+        BE.idliquidacion = Datos.Insertar("INSERT INTO liquidacion_consignacion (numero, descripcion, abreviado, fecha_inicio, fecha_fin, idempresa, codigo_estado, idauditoria) " &
+            "VALUES ((SELECT COALESCE(MAX(numero), 0) + 1 FROM liquidacion_consignacion WHERE idempresa = @e), @descripcion, @abreviado, @fecha_inicio, @fecha_fin, @e, '01', @idauditoria)",
+            Datos.DeBE(BE, "@e", Datos.IdEmpresa()))
+        Return BE.idliquidacion
+    End Function
+
+    ''' <summary>Updates a period not yet invoiced.</summary>
+    Public Function actualizar(ByVal BE As Liquidaciones_BE) As Boolean
+        Using l As New Datos.Lote()
+            BE.idauditoria = l.Auditar(BE.idauditoria, "MODIFICACION")
+            If l.Ejecutar("UPDATE liquidacion_consignacion SET descripcion = @descripcion, abreviado = @abreviado, fecha_inicio = @fecha_inicio, fecha_fin = @fecha_fin, " &
+                          "idauditoria = @idauditoria WHERE idliquidacion = @idliquidacion AND flag_facturado = 'N'", Datos.DeBE(BE)) = 0 Then Return False
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
     ''' <summary>The company's liquidations of the period, of a consignee (0: all), with their totals.</summary>
     Public Function listarLiquidaciones(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal IdEmpresa As Object, ByVal IdPersona As Object) As DataTable
         Return Datos.Tabla("SELECT a.idliquidacion AS ""IDLIQUIDACION"", 'LIQ-' || CAST(a.numero AS varchar(10)) AS ""DOCUMENTO"", a.fecha_inicio AS ""FECHA"", a.fecha_inicio AS ""FECHAINICIO"", " &
@@ -25,6 +51,26 @@ Public Class Liquidaciones_BL
             "d.valor_venta - ROUND(d.valor_venta / 1.18, 2) AS ""IGV"", d.valor_venta AS ""IMPORTE_TOTAL"", a.porc_acuerdo AS ""%_ACUERDO"", CAST(d.tipodoc AS varchar(5)) AS ""TIPO"" " &
             "FROM liquidacion_consignacion_detalle d JOIN liquidacion_consignacion a ON a.idliquidacion = d.idliquidacion LEFT JOIN producto pr ON pr.codigo_producto = d.codigo_producto " &
             "WHERE d.idliquidacion = @id ORDER BY d.secuencia", "@id", CInt(Val(If(IdLiquidacion, 0))))
+    End Function
+
+    ''' <summary>A new liquidation of the consignee for the period at the agreed share: its lines are the sales of the period (not annulled)
+    ''' made from the consignee's warehouses (configuracion_consignacion). Returns its id.</summary>
+    Public Function nuevo(ByVal IdPersona As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal PorcAcuerdo As Object, ByVal Descripcion As Object) As Integer
+        Using l As New Datos.Lote()
+            Dim numero = CInt(l.Escalar("SELECT COALESCE(MAX(numero), 0) + 1 FROM liquidacion_consignacion WHERE idempresa = @e", "@e", Datos.IdEmpresa()))
+            Dim id = l.Insertar("INSERT INTO liquidacion_consignacion (numero, descripcion, idempresa, idpersona, fecha_inicio, fecha_fin, porc_acuerdo, idauditoria) " &
+                "VALUES (@n, @d, @e, @p, @fi, @ff, @porc, @aud)", "@n", numero, "@d", CStr(If(Descripcion, "")), "@e", Datos.IdEmpresa(), "@p", CInt(Val(If(IdPersona, 0))),
+                "@fi", CDate(FechaIni).Date, "@ff", CDate(FechaFin).Date, "@porc", CDec(Val(If(PorcAcuerdo, 0))), "@aud", l.Auditar(0, "CREACION"))
+            l.Ejecutar("INSERT INTO liquidacion_consignacion_detalle (idliquidacion, secuencia, fecha, idsucursal, codigo_producto, descripcion, cantidad, valor_venta, " &
+                "dscto_total, ticket, sucursal) SELECT @id, ROW_NUMBER() OVER (ORDER BY c.fecha_documento, d.idtransaccion, d.secuencia), c.fecha_documento, c.idsucursal, " &
+                "d.codigo_producto, d.producto, d.cantidad, d.importe_total, d.importe_descuento, CAST(c.numero_serie AS varchar(10)) || '-' || CAST(c.numero_documento AS varchar(20)), " &
+                "CAST(c.idsucursal AS varchar(10)) FROM detalle_documento d JOIN cabecera_documento c ON c.idtransaccion = d.idtransaccion " &
+                "WHERE c.idalmacen IN (SELECT idalmacen FROM configuracion_consignacion WHERE idpersona = @p AND codigo_estado = '01') AND c.codigo_estado <> '05' " &
+                "AND CAST(c.fecha_documento AS date) BETWEEN CAST(@fi AS date) AND CAST(@ff AS date)",
+                "@id", id, "@p", CInt(Val(If(IdPersona, 0))), "@fi", CDate(FechaIni).Date, "@ff", CDate(FechaFin).Date)
+            l.Confirmar()
+            Return id
+        End Using
     End Function
 
     ''' <summary>Annuls a liquidation not yet invoiced.</summary>

@@ -141,7 +141,7 @@ Public Class Pedidos_BL
     End Function
 
     Public Function listarTodosVendedoresMayorista() As DataTable
-        Return Datos.Tabla("SELECT codigo_vendedor AS idvendedor, codigo_vendedor, vendedor, abreviado FROM vendedor WHERE codigo_estado = '01' AND flag_mayorista = 'S' ORDER BY vendedor")
+        Return Datos.Tabla("SELECT codigo_vendedor AS idvendedor, vendedor, codigo_vendedor, abreviado FROM vendedor WHERE codigo_estado = '01' AND flag_mayorista = 'S' ORDER BY vendedor")
     End Function
 
     ''' <summary>The customer's delivery points (persona_local).</summary>
@@ -264,6 +264,35 @@ Public Class Pedidos_BL
         Return Datos.Tabla("SELECT a.idpedido, a.secuencia, a.codigo_producto, a.codigo_producto AS codigo_producto_conversion, pr.producto, pr.codigo_unimed AS unidad_medida, " &
             "a.cantidad, a.cantidad AS cantidad_solicitada, a.cantidad_atendida AS CANTIDAD_ATENDIDA FROM pedido_detalle a LEFT JOIN producto pr ON pr.codigo_producto = a.codigo_producto " &
             "WHERE a.idpedido = @id ORDER BY a.secuencia", "@id", CInt(Val(If(Idpedido, 0))))
+    End Function
+
+    ''' <summary>Transfer of the order's goods on consignment, in one transaction: the exit BE (warehouse, person: the order's when 0),
+    ''' its entry BEInverso into the destination (when 0, the consignee's warehouse of configuracion_consignacion; none: no entry), and
+    ''' the lines' quantities added to the order's cantidad_atendida (by Secuencia_Pedido). Returns the exit's idkardex.</summary>
+    Public Shared Function TransferirConsignacion(ByVal IdPedido As Object, ByVal BE As Kardex_BE, ByVal BEInverso As Kardex_BE) As Integer
+        Dim id = CInt(Val(If(IdPedido, 0)))
+        Using l As New Datos.Lote()
+            Dim p = l.Tabla("SELECT idalmacen, idpersona FROM pedido WHERE idpedido = @id", "@id", id)
+            If p.Rows.Count = 0 Then Return 0
+            If BE.IdAlmacen = 0 Then BE.IdAlmacen = Kardex_BL.Id(p.Rows(0)("idalmacen"))
+            If BE.IdPersona = 0 Then BE.IdPersona = Kardex_BL.Id(p.Rows(0)("idpersona"))
+            If BE.Idalmacen_destino = 0 Then BE.Idalmacen_destino = Kardex_BL.Id(l.Escalar("SELECT MIN(idalmacen) FROM configuracion_consignacion WHERE idpersona = @p AND codigo_estado = '01'", "@p", BE.IdPersona))
+            If BE.IdAlmacen = 0 Then Return 0
+            Kardex_BL.Grabar(l, BE)
+            If BE.Idalmacen_destino > 0 Then
+                BEInverso.IdAlmacen = BE.Idalmacen_destino : BEInverso.idalmacen_origen = BE.IdAlmacen : BEInverso.IdPersona = BE.IdPersona
+                BEInverso.Detalles = BE.Detalles
+                Kardex_BL.Grabar(l, BEInverso)
+                l.Ejecutar("UPDATE kardex SET idkardex_referencia = @o WHERE idkardex = @i", "@o", BE.IdKardex, "@i", BEInverso.IdKardex)
+                l.Ejecutar("UPDATE kardex SET idkardex_destino = @i WHERE idkardex = @o", "@o", BE.IdKardex, "@i", BEInverso.IdKardex)
+            End If
+            For Each d In BE.Detalles
+                l.Ejecutar("UPDATE pedido_detalle SET cantidad_atendida = COALESCE(cantidad_atendida, 0) + @c WHERE idpedido = @id AND secuencia = @s",
+                           "@c", d.Cantidad, "@id", id, "@s", d.Secuencia_Pedido)
+            Next
+            l.Confirmar()
+        End Using
+        Return BE.IdKardex
     End Function
 
     Public Function tranferenciaPedidosIdComercial(ByVal Idpedido As Object) As DataTable

@@ -33,6 +33,16 @@ Public Class Puntos_BL
                            "INNER JOIN tarjeta_tipo k ON k.idtipotarjeta = t.idtipotarjeta WHERE t.idtarjeta = @id", "@id", CInt(Val(If(IdTarjeta, 0))))
     End Function
 
+    ''' <summary>Issues a new card (PuntosChicGaldabex_edit); returns its id, 0 when the number is already taken.</summary>
+    Public Function nuevaTarjeta(ByVal Numero As Object, ByVal Dni As Object, ByVal Nombre As Object, ByVal IdTipoTarjeta As Object) As Integer
+        Dim numero_tarjeta = CStr(If(Numero, "")).Trim()
+        If CInt(Datos.Escalar("SELECT COUNT(*) FROM puntos_tarjeta WHERE numero_tarjeta = @n", "@n", numero_tarjeta)) > 0 Then Return 0
+        Dim idpersona = Datos.Escalar("SELECT MIN(idpersona) FROM persona WHERE numero_identidad = @d", "@d", CStr(If(Dni, "")).Trim())
+        Return Datos.Insertar("INSERT INTO puntos_tarjeta (numero_tarjeta, idpersona, idtipotarjeta, dni, nombre, idempresa, idauditoria) VALUES (@n, @p, @t, @d, @nom, @e, @a)",
+                              "@n", numero_tarjeta, "@p", If(idpersona, 0), "@t", CInt(Val(If(IdTipoTarjeta, 1))), "@d", CStr(If(Dni, "")).Trim(),
+                              "@nom", CStr(If(Nombre, "")).Trim(), "@e", Datos.IdEmpresa(), "@a", Datos.Auditar(0, "CREACION"))
+    End Function
+
     Public Function cuentaMovimientosPorTarjeta(ByVal IdTarjeta As Object) As Integer
         Return CInt(Datos.Escalar("SELECT COUNT(*) FROM puntos_movimiento WHERE idtarjeta = @id", "@id", CInt(Val(If(IdTarjeta, 0)))))
     End Function

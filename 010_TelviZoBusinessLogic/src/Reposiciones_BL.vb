@@ -185,6 +185,23 @@ Public Class Reposiciones_BL
                               "@e", Estado, "@id", CInt(Val(If(IdReposicion, 0)))) > 0
     End Function
 
+    ''' <summary>Dispatch of an open transfer ('01' to '09' dispatched): each line's por_despachar (TB of the dispatch screens,
+    ''' by iditem) is added to its cantidad_despachada. False when the transfer is not open.</summary>
+    Public Shared Function Despachar(ByVal IdReposicion As Object, ByVal TB As DataTable) As Boolean
+        Dim id = CInt(Val(If(IdReposicion, 0)))
+        Using l As New Datos.Lote()
+            Dim aud = l.Auditar(Kardex_BL.Id(l.Escalar("SELECT idauditoria FROM reposicion_cabecera WHERE idreposicion = @id", "@id", id)), "DESPACHO")
+            If l.Ejecutar("UPDATE reposicion_cabecera SET codigo_estado = '09', idauditoria = @aud WHERE idreposicion = @id AND codigo_estado = '01'", "@aud", aud, "@id", id) = 0 Then Return False
+            For Each r As DataRow In TB.Rows
+                If IsDBNull(r("por_despachar")) OrElse CDec(r("por_despachar")) <= 0 Then Continue For
+                l.Ejecutar("UPDATE reposicion_detalle SET cantidad_despachada = COALESCE(cantidad_despachada, 0) + @c WHERE idreposicion = @id AND iditem = @i",
+                           "@c", CDec(r("por_despachar")), "@id", id, "@i", Kardex_BL.Id(r("iditem")))
+            Next
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
     Public Shared Function Lista_CB_Tipo_Transferencias() As DataTable
         Return Datos.Tabla("SELECT idtipo, tipo FROM reposicion_tipo ORDER BY idtipo")
     End Function

@@ -62,4 +62,68 @@ Public Class Sucursal_BL
         End Using
     End Function
 
+    Private Const Columnas As String = "sucursal, abreviado, nombre_tienda, direccion1, direccion2, giro_rubro, telefono, idempresa, idalmacen, idcanal, idlista, idprecio, " &
+        "centro_costo, codigo_marca, idtipo_sucursal, codigo_punto_emision, puerto_ticketera, tipo_negocio, flag_filtro_marca, flag_factura_electronica, flag_matricial, " &
+        "flag_consignacion, idalmacen_consignacion, metros_cuadrados, fecha_inicio, longitud_x, latitud_y, codigo_estado, idauditoria"
+
+    ''' <summary>Branch types (SucursalesEdit's lookup).</summary>
+    Public Shared Function Lista_Tipos() As DataTable
+        Return Datos.Tabla("SELECT idtipo_sucursal AS IDTIPO_SUCURSAL, tipo_sucursal AS TIPO_SUCURSAL FROM tipo_sucursal WHERE codigo_estado = '01' ORDER BY idtipo_sucursal")
+    End Function
+
+    ''' <summary>The branch's bank accounts, users and brands (every brand, ACTIVO True for the branch's), as SucursalesEdit's grids show them.</summary>
+    Public Shared Function traerCuentas(ByVal IdSucursal As Integer) As DataTable
+        Return Datos.Tabla("SELECT idsucursal AS IDSUCURSAL, secuencia AS SECUENCIA, codigo_banco AS CODIGO_BANCO, cuenta_banco AS CUENTA_BANCO, codigo_moneda AS CODIGO_MONEDA, " &
+                           "cuenta AS CUENTA, descripcion AS DESCRIPCION FROM sucursal_cuenta_banco WHERE idsucursal = @id ORDER BY secuencia", "@id", IdSucursal)
+    End Function
+
+    Public Shared Function traerUsuarios(ByVal IdSucursal As Integer) As DataTable
+        Return Datos.Tabla("SELECT u.codigo_usuario AS CODIGO_USUARIO, u.nombre AS NOMBRE, u.cargo AS CARGO, u.email AS EMAIL, s.idsucursal AS IDSUCURSAL, m.sucursal AS SUCURSAL " &
+                           "FROM sucursal_usuario s JOIN usuario u ON u.codigo_usuario = s.codigo_usuario LEFT JOIN m_sucursales m ON m.idsucursal = s.idsucursal " &
+                           "WHERE s.idsucursal = @id ORDER BY u.nombre", "@id", IdSucursal)
+    End Function
+
+    Public Shared Function traerMarcas(ByVal IdSucursal As Integer) As DataTable
+        Return Datos.Booleano(Datos.Tabla("SELECT CASE WHEN s.codigo_marca IS NULL THEN 0 ELSE 1 END AS ACTIVO, m.marca, m.codigo_marca FROM marca m " &
+                           "LEFT JOIN sucursal_marca s ON s.codigo_marca = m.codigo_marca AND s.idsucursal = @id ORDER BY m.marca", "@id", IdSucursal), "ACTIVO")
+    End Function
+
+    ''' <summary>Saves the branch (new when idsucursal is 0), its location, bank accounts, users and active brands; returns its id.</summary>
+    Public Shared Function Grabar(ByVal BE As Sucursal_BE, ByVal Ubicacion As Sucursal_BE.Sucursales_Ubicacion_BE, ByVal Cuentas As DataTable,
+                                  ByVal Usuarios As DataTable, ByVal Marcas As DataTable) As Integer
+        Using l As New Datos.Lote
+            BE.idauditoria = l.Auditar(BE.idauditoria, If(BE.idsucursal = 0, "CREACION", "MODIFICACION"))
+            If BE.idsucursal = 0 Then
+                BE.idsucursal = l.Insertar("INSERT INTO m_sucursales (" & Columnas & ") VALUES (@" & Columnas.Replace(", ", ", @") & ")", Datos.DeBE(BE))
+            Else
+                Dim sets = String.Join(", ", Array.ConvertAll(Columnas.Split(","c), Function(c) c.Trim() & " = @" & c.Trim()))
+                l.Ejecutar("UPDATE m_sucursales SET " & sets & " WHERE idsucursal = @idsucursal", Datos.DeBE(BE))
+            End If
+            Dim id = BE.idsucursal
+            Ubicacion.idsucursal = id
+            For Each t In {"sucursales_ubicacion", "sucursal_cuenta_banco", "sucursal_usuario", "sucursal_marca"}
+                l.Ejecutar("DELETE FROM " & t & " WHERE idsucursal = @id", "@id", id)
+            Next
+            l.Ejecutar("INSERT INTO sucursales_ubicacion (idsucursal, ubigeo, idoperador, flag_centro_comercial, idcentro_comercial, idpais, iddepartamento, idprovincias, iddistrito, codigo, idzona) " &
+                       "VALUES (@idsucursal, @ubigeo, @idoperador, @flag_centro_comercial, @idcentro_comercial, @idPais, @idDepartamento, @idprovincias, @idDistrito, @codigo, @idZona)", Datos.DeBE(Ubicacion))
+            Dim n = 0
+            For Each r As DataRow In Cuentas.Select()
+                n += 1
+                l.Ejecutar("INSERT INTO sucursal_cuenta_banco (idsucursal, secuencia, codigo_banco, cuenta_banco, codigo_moneda, cuenta, descripcion) VALUES (@id, @s, @b, @c, @m, @cta, @d)",
+                           "@id", id, "@s", n, "@b", r("CODIGO_BANCO").ToString(), "@c", r("CUENTA_BANCO").ToString(), "@m", r("CODIGO_MONEDA").ToString(),
+                           "@cta", r("CUENTA").ToString(), "@d", r("DESCRIPCION").ToString())
+            Next
+            For Each r As DataRow In Usuarios.Select()
+                l.Ejecutar("INSERT INTO sucursal_usuario (idsucursal, codigo_usuario) VALUES (@id, @u)", "@id", id, "@u", r("CODIGO_USUARIO").ToString())
+            Next
+            For Each r As DataRow In Marcas.Select()
+                If Not r.IsNull("ACTIVO") AndAlso CBool(r("ACTIVO")) Then
+                    l.Ejecutar("INSERT INTO sucursal_marca (idsucursal, codigo_marca) VALUES (@id, @m)", "@id", id, "@m", CInt(r("codigo_marca")))
+                End If
+            Next
+            l.Confirmar()
+            Return id
+        End Using
+    End Function
+
 End Class

@@ -45,6 +45,44 @@ Public Class TomaInventario_BL
         End Using
     End Function
 
+    ''' <summary>Adjusts the stock to the count (the Ajuste screen): the lines not yet adjusted whose count differs from the system
+    ''' stock become an internal guide of entry (Mov_Ingreso, the surplus) and one of exit (Mov_Salida, the shortage) in the
+    ''' count's warehouse; with Flag_Almacen_Ajustes the adjustment warehouse Almacen_Ajuste takes the opposite movements.
+    ''' Each line keeps the guide that adjusted it (codigo_guia_almacen). Returns False when nothing was left to adjust.</summary>
+    Public Shared Function Generar_Ajuste(ByVal Codigo_Inventario As Object, ByVal Codigo_Almacen As Object, ByVal Almacen_Ajuste As Object,
+                                          ByVal Flag_Almacen_Ajustes As Boolean, ByVal Mov_Ingreso As Object, ByVal Mov_Salida As Object) As Boolean
+        Using l As New Datos.Lote()
+            Dim idalmacen = Kardex_BL.Id(l.Escalar("SELECT " & Almacen, "@almx", CStr(If(Codigo_Almacen, ""))))
+            Dim lineas = l.Tabla("SELECT d.secuencia, d.codigo_producto, p.codigo_unimed, d.cantidad - d.cantidad_sistema AS diferencia FROM toma_inventario_detalle d " &
+                "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE d.codigo_inventario = @id AND d.codigo_almacen = @alm " &
+                "AND d.cantidad <> d.cantidad_sistema AND d.codigo_guia_almacen IS NULL", "@id", Kardex_BL.Id(Codigo_Inventario), "@alm", CStr(If(Codigo_Almacen, "")))
+            If lineas.Rows.Count = 0 OrElse idalmacen = 0 Then Return False
+            For Each sobra In {True, False}
+                Dim filas = lineas.Select(If(sobra, "diferencia > 0", "diferencia < 0"))
+                If filas.Length = 0 Then Continue For
+                Dim guia As Integer = 0
+                For Each alm In If(Flag_Almacen_Ajustes, {idalmacen, Kardex_BL.Id(Almacen_Ajuste)}, {idalmacen})
+                    Dim entra = (alm = idalmacen) = sobra
+                    Dim BE As New Kardex_BE With {.IdAlmacen = alm, .Codigo_Documento = "033", .Fecha = Now, .Idinventario = Kardex_BL.Id(Codigo_Inventario),
+                        .IdMovimiento = Kardex_BL.Id(If(entra, Mov_Ingreso, Mov_Salida)), .Tipo_movimiento = If(entra, "E", "S"),
+                        .Glosa = "AJUSTE POR TOMA DE INVENTARIO " & Kardex_BL.Id(Codigo_Inventario), .Detalles = New List(Of Kardex_BE.DetalleBE)}
+                    For Each r In filas
+                        BE.Detalles.Add(New Kardex_BE.DetalleBE With {.Codigo_Producto = r("codigo_producto"), .Codigo_UniMed = If(IsDBNull(r("codigo_unimed")), Nothing, r("codigo_unimed")),
+                                                                       .Cantidad = Math.Abs(CDec(r("diferencia"))), .Costo_Movimiento = Kardex_BL.Costo(r("codigo_producto"), idalmacen)})
+                    Next
+                    Dim idkardex = Kardex_BL.Grabar(l, BE)
+                    If guia = 0 Then guia = idkardex
+                Next
+                For Each r In filas
+                    l.Ejecutar("UPDATE toma_inventario_detalle SET codigo_guia_almacen = @g WHERE codigo_inventario = @id AND codigo_almacen = @alm AND secuencia = @s",
+                               "@g", guia, "@id", Kardex_BL.Id(Codigo_Inventario), "@alm", CStr(If(Codigo_Almacen, "")), "@s", r("secuencia"))
+                Next
+            Next
+            l.Confirmar()
+        End Using
+        Return True
+    End Function
+
     Private Shared Sub Lineas(l As Datos.Lote, BE As TomaInventario_BE)
         For Each d In If(BE.Detalles, New List(Of TomaInventario_BE.DetalleBE))
             l.Ejecutar("INSERT INTO toma_inventario_detalle (codigo_inventario, codigo_almacen, secuencia, codigo_producto, cantidad, cantidad_sistema, codigo_estado, idzona) " &

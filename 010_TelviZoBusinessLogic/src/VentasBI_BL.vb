@@ -38,6 +38,15 @@ Public Class VentasBI_BL
         Return Ventas(Desde, Hasta, Filtro, IdPersona, Filtro2)
     End Function
 
+    ''' <summary>The sales analysis (AnalisisVentas): the lines between the dates, Filtro given SQL over the aliases, IdPersona (not 0) one customer.</summary>
+    Public Shared Function AnalisisVentas(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object, ByVal IdPersona As Integer) As DataTable
+        Return Ventas(Desde, Hasta, Filtro, IdPersona, Nothing)
+    End Function
+
+    Public Shared Function DMVentas(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object, ByVal IdPersona As Integer, ByVal Filtro2 As Object) As DataTable
+        Return Ventas(Desde, Hasta, Filtro, IdPersona, Filtro2)
+    End Function
+
     Public Shared Function DMClientes(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object, ByVal IdPersona As Object, ByVal Filtro2 As Object) As DataTable
         Return Ventas(Desde, Hasta, Filtro, CInt(Val(If(IdPersona, 0))), Filtro2)
     End Function
@@ -64,6 +73,20 @@ Public Class VentasBI_BL
         Return Datos.Tabla("SELECT v.sucursal, v.marca, v.categoria, v.linea, v.codigo_producto, v.producto, SUM(v.cantidad) AS cantidad, SUM(v.importe_total) AS importe_total, " &
                            "COUNT(DISTINCT v.idtransaccion) AS tickets FROM (" & Lineas & ") v GROUP BY v.sucursal, v.marca, v.categoria, v.linea, v.codigo_producto, v.producto " &
                            "ORDER BY v.sucursal, v.producto", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1))
+    End Function
+
+    ''' <summary>Depth of the assortment for the pivot (DMProfundidad): per branch, product, month and week, units, net amount and cost sold
+    ''' between the dates, and the same of the year before (hist); Filtro is given SQL over the row (v).</summary>
+    Public Shared Function DMProfundidad(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
+        Dim d = ConsultasVentasCaja_BL.Dia(Desde), h = ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1)
+        Return Datos.Tabla("SELECT v.empresa, v.sucursal, v.categoria, v.linea, v.codigo_padre, v.codigo_producto, v.producto, v.marca, v.coleccion, v.origen AS hecho_en, v.temporada, " &
+            "v.mes, EXTRACT(WEEK FROM v.fecha_documento) AS semana, SUM(CASE WHEN v.fecha_documento >= @d THEN v.cantidad ELSE 0 END) AS venta_unid_actual, " &
+            "SUM(CASE WHEN v.fecha_documento >= @d THEN v.importe_subtotal ELSE 0 END) AS venta_neta_actual, SUM(CASE WHEN v.fecha_documento >= @d THEN v.costo_venta ELSE 0 END) AS costo_venta_actual, " &
+            "SUM(CASE WHEN v.fecha_documento < @d THEN v.cantidad ELSE 0 END) AS venta_unid_hist, SUM(CASE WHEN v.fecha_documento < @d THEN v.importe_subtotal ELSE 0 END) AS venta_neta_hist, " &
+            "SUM(CASE WHEN v.fecha_documento < @d THEN v.costo_venta ELSE 0 END) AS costo_venta_hist FROM (" & Lineas.Replace("c.fecha_documento >= @d AND c.fecha_documento < @h",
+            "((c.fecha_documento >= @d AND c.fecha_documento < @h) OR (c.fecha_documento >= @d1 AND c.fecha_documento < @h1))") & ") v WHERE 1 = 1" & Datos.Filtro(Filtro) &
+            " GROUP BY v.empresa, v.sucursal, v.categoria, v.linea, v.codigo_padre, v.codigo_producto, v.producto, v.marca, v.coleccion, v.origen, v.temporada, v.mes, " &
+            "EXTRACT(WEEK FROM v.fecha_documento) ORDER BY v.sucursal, v.producto", "@d", d, "@h", h, "@d1", d.AddYears(-1), "@h1", h.AddYears(-1))
     End Function
 
     ''' <summary>Net sales per branch and category between the dates against the month's targets (ventas_meta).</summary>

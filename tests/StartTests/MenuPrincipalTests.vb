@@ -16,7 +16,7 @@ Public Class MenuPrincipalTests
             Dim modulos = filas.Where(Function(m) m.IdPadre = 0).Select(Function(m) m.Menu).ToList()
             Assert.Equal(modulos, principal.MenuPrincipal.Items.Cast(Of ToolStripMenuItem).Select(Function(i) i.Text).ToList())
             principal.Show()
-            For Each formulario In {"Clientes", "AnalisisVentas"}
+            For Each formulario In {"Clientes", "Tran_Orden_Compra", "AnalisisVentas"}
                 Dim pantalla As Form = principal.Abrir(filas.Single(Function(m) m.Formulario = formulario))
                 Assert.Equal(formulario, pantalla.GetType().Name)
                 Assert.Same(principal, pantalla.MdiParent)

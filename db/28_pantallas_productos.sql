@@ -1,0 +1,31 @@
+-- Finders (UC_Buscador_Nuevo) of the product screens (Man_Producto_Edit, ProductoBA, ProductoCompletoEdit,
+-- ProductoTelasEdit, ProductoTerminadoEdit) that no other file defines, and the fabric-name characteristic
+-- that ProductoTelasEdit's "Nombre Tela" finder lists and its "CREAR" button adds to, and its fabric colours.
+
+INSERT INTO mb_demo.caracteristica (idcaracteristica, caracteristica, identificador, flag_planificacion, codigo_estado)
+VALUES (2801, 'NOMBRE TELA', 'NOMBRE TELA', 'N', '01'), (2802, 'COLORES TELAS', 'COLORES TELAS', 'N', '01')
+ON CONFLICT DO NOTHING;
+
+-- The fabric colours its colour grid offers (its finder is filtered on identificador 'COLORES TELAS').
+INSERT INTO mb_demo.caracteristica_item (iditem, idcaracteristica, item, abreviado, codigo_estado)
+VALUES (280201, 2802, 'CRUDO', 'CR', '01'), (280202, 2802, 'BLANCO', 'BL', '01'), (280203, 2802, 'NEGRO', 'NG', '01')
+ON CONFLICT DO NOTHING;
+
+INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
+    (5069, 'iditem', 'item', 'Items', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'''),
+    (5208, 'iditem', 'item', 'Items', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'''),
+    (5238, 'iditem', 'item', 'Items', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'''),
+    (5244, 'iditem', 'item', 'Nombres de tela', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'' AND c.identificador = ''NOMBRE TELA'''),
+    (5209, 'idcaracteristica', 'caracteristica', 'Características', 'SELECT a.idcaracteristica, a.caracteristica, a.identificador FROM caracteristica a WHERE a.codigo_estado = ''01'''),
+    (5102, 'idpersona', 'persona', 'Proveedores', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.minicodigo FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 2 WHERE p.codigo_estado = ''01'''),
+    (5153, 'idpersona', 'persona', 'Proveedores', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.minicodigo FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 2 WHERE p.codigo_estado = ''01'''),
+    (5243, 'idpersona', 'persona', 'Codigos de proveedor', 'SELECT p.idpersona, p.persona, p.minicodigo FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 2 WHERE p.codigo_estado = ''01'''),
+    (5152, 'codigo_producto', 'producto', 'Productos padre', 'SELECT a.codigo_producto, a.producto, a.flag_padre, a.codigo_unimed FROM producto a WHERE a.codigo_estado = ''01'''),
+    (5162, 'codigo_producto', 'producto', 'Productos padre', 'SELECT a.codigo_producto, a.producto, a.flag_padre, a.codigo_unimed FROM producto a WHERE a.codigo_estado = ''01'''),
+    (5242, 'codigo_producto', 'producto', 'Productos padre', 'SELECT a.codigo_producto, a.producto, a.flag_padre, a.codigo_unimed FROM producto a WHERE a.codigo_estado = ''01'''),
+    (5239, 'codigo_producto', 'producto', 'Insumos', 'SELECT a.codigo_producto, a.producto, a.codigo_unimed FROM producto a WHERE a.codigo_estado = ''01'''),
+    (5240, 'codigo_producto', 'producto', 'Productos de amarre', 'SELECT a.codigo_producto, a.producto, COALESCE((SELECT MAX(d.precio) FROM lista_precio_detalle d WHERE d.codigo_producto = a.codigo_producto), 0) AS Precio, COALESCE((SELECT MAX(d.porc_descuento) FROM lista_precio_detalle d WHERE d.codigo_producto = a.codigo_producto), 0) AS Dscto FROM producto a WHERE a.codigo_estado = ''01'''),
+    (5154, 'idprecio', 'descripcion', 'Tipos de precio', 'SELECT a.idprecio, a.descripcion, a.identificador FROM tipo_precio a WHERE a.codigo_estado = ''01'''),
+    (5155, 'idlista', 'lista', 'Listas de precios', 'SELECT a.idlista, a.lista, a.abreviado FROM lista_precio a WHERE a.codigo_estado = ''01'''),
+    (5237, 'idlista', 'lista', 'Listas de precios', 'SELECT a.idlista, a.lista, a.abreviado FROM lista_precio a WHERE a.codigo_estado = ''01''')
+ON CONFLICT DO NOTHING;

@@ -1,0 +1,218 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+
+''' <summary>Report and list screens of issue 10 (AnalisisVentas, Movimientos ...) opened as the menu opens them, on data the test makes.</summary>
+Public Class PantallasFTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    ''' <summary>A control or bar item of the screen (its designer's fields are Friend).</summary>
+    Private Shared Function Ctl(pantalla As Form, nombre As String) As Object
+        Return pantalla.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(pantalla)
+    End Function
+
+    Private Shared Function Tabla(pantalla As Form, control As String) As DataTable
+        Return DirectCast(Ctl(pantalla, control).DataSource, DataTable)
+    End Function
+
+    Private Shared Function Ejecutar(sql As String, ParamArray valores() As Object) As Object
+        Using cn As New SqlConnection(General.Conexion()), cmd As New SqlCommand(sql, cn)
+            For i = 0 To valores.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(valores(i)), valores(i + 1))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Presses the bar button and waits, pumping the window's messages, until the screen's worker gives the button back.</summary>
+    Private Shared Sub Pulsar(pantalla As Form, boton As String)
+        Dim b = Ctl(pantalla, boton)
+        b.PerformClick()
+        Dim limite = Now.AddSeconds(60)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop Until b.Enabled OrElse Now > limite
+    End Sub
+
+    ''' <summary>A sale (header and one line of the product) on the day; returns its id.</summary>
+    Private Shared Function Venta(dia As Date, codigo As String, cantidad As Decimal, total As Decimal) As Integer
+        Dim id = CInt(Ejecutar("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, " &
+                               "nombre, importe_total, codigo_estado) VALUES (1, 1, '03', 1, 77, 'B001-77', @f, 'CLIENTE PRUEBA', @t, '12') RETURNING idtransaccion", "@f", dia, "@t", total))
+        Ejecutar("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, precio_unitario, importe_subtotal, importe_total) " &
+                 "VALUES (@id, 1, @c, 'PRODUCTO PRUEBA', @q, 1, @t, @t)", "@id", id, "@c", codigo, "@q", cantidad, "@t", total)
+        Return id
+    End Function
+
+    Private Shared Sub BorrarVentas(ParamArray ids() As Integer)
+        For Each id In ids
+            Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", id)
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)
+        Next
+    End Sub
+
+    ''' <summary>Opens the report screen on one product's sales of the range and presses its refresh button.</summary>
+    Private Shared Sub Consultar(pantalla As Form, desde As Date, hasta As Date, codigo As String, boton As String)
+        pantalla.Show()
+        Ctl(pantalla, "deFechaInicio").EditValue = desde
+        Ctl(pantalla, "deFechaFin").EditValue = hasta
+        Ctl(pantalla, "txtFiltro").EditValue = codigo
+        Pulsar(pantalla, boton)
+    End Sub
+
+    <Fact>
+    Public Sub AnalisisVentasActualizarLlenaElPivotConLasVentasDelRango()
+        Dim codigo = "PFAV" & Now.Ticks Mod 100000000
+        Dim id = Venta(New Date(2001, 3, 15), codigo, 2, 30)
+        Try
+            Using pantalla As New AnalisisVentas
+                Consultar(pantalla, New Date(2001, 3, 1), New Date(2001, 3, 31), codigo, "btnActualizar")
+                Dim fila = Tabla(pantalla, "PivotGridControl1").Rows.Cast(Of DataRow).Single()
+                Assert.Equal(codigo, fila("codigo_producto"))
+                Assert.Equal(2D, CDec(fila("cantidad")))
+                Assert.Equal(30D, CDec(fila("importe_total")))
+            End Using
+        Finally
+            BorrarVentas(id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DMVentasActualizarFiltraPorCodigoDeProducto()
+        Dim codigo = "PFDV" & Now.Ticks Mod 100000000
+        Dim id = Venta(New Date(2001, 4, 10), codigo, 3, 45)
+        Try
+            Using pantalla As New DMVentas
+                Consultar(pantalla, New Date(2001, 4, 1), New Date(2001, 4, 30), codigo, "btnActualizar")
+                Assert.Equal(45D, CDec(Tabla(pantalla, "PivotGridControl1").Rows.Cast(Of DataRow).Single()("importe_total")))
+            End Using
+        Finally
+            BorrarVentas(id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DMTXD_B2BActualizarTomaLasVentasDeLaSucursalMarcada()
+        Dim codigo = "PFTX" & Now.Ticks Mod 100000000
+        Dim id = Venta(New Date(2001, 5, 10), codigo, 1, 12)
+        Try
+            Using pantalla As New DMTXD_B2B
+                pantalla.Show()
+                Ctl(pantalla, "cbTXD").EditValue = CStr(Ejecutar("SELECT sucursal FROM m_sucursales WHERE idsucursal = 1"))
+                Consultar(pantalla, New Date(2001, 5, 1), New Date(2001, 5, 31), codigo, "btnActualizar")
+                Assert.Equal(codigo, Tabla(pantalla, "PivotGridControl1").Rows.Cast(Of DataRow).Single()("codigo_producto"))
+            End Using
+        Finally
+            BorrarVentas(id)
+        End Try
+    End Sub
+
+    ''' <summary>The depth of a product: what it sold in the range against the same range a year before.</summary>
+    <Fact>
+    Public Sub DMProfundidadComparaConElAnioAnterior()
+        Dim codigo = "PFPR" & Now.Ticks Mod 100000000
+        Dim ids = {Venta(New Date(2001, 6, 10), codigo, 4, 40), Venta(New Date(2000, 6, 12), codigo, 1, 10), Venta(New Date(2001, 7, 10), codigo, 9, 90)}
+        Try
+            Using pantalla As New DMProfundidad
+                Consultar(pantalla, New Date(2001, 6, 1), New Date(2001, 6, 30), codigo, "btnBuscar")
+                Dim tb = Tabla(pantalla, "PivotGridControl1")
+                Assert.Equal(4D, CDec(tb.Compute("SUM(venta_unid_actual)", "")))
+                Assert.Equal(1D, CDec(tb.Compute("SUM(venta_unid_hist)", "")))
+            End Using
+        Finally
+            BorrarVentas(ids)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MovimientosBuscarMuestraDocumentosLineasYElDetalleDelDocumento()
+        Dim codigo = "PFMV" & Now.Ticks Mod 100000000
+        Dim id = CInt(Ejecutar("INSERT INTO kardex (idalmacen, codigo_documento, numero_serie, numero_documento, fecha, idmovimiento, tipo_movimiento, glosa) " &
+                               "VALUES (1, '001', 1, 5, @f, 1, 'E', 'PRUEBA') RETURNING idkardex", "@f", New Date(2001, 8, 3)))
+        Try
+            Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, cantidad, costo_movimiento) VALUES (@id, 1, @c, 5, 2)", "@id", id, "@c", codigo)
+            Using pantalla As New Movimientos
+                Consultar(pantalla, New Date(2001, 8, 1), New Date(2001, 8, 31), codigo, "btnActualizar")
+                Assert.Equal(id, CInt(Tabla(pantalla, "gcDocumentos").Rows.Cast(Of DataRow).Single()("idkardex")))
+                Dim linea = Tabla(pantalla, "gcMovimientos").Rows.Cast(Of DataRow).Single()
+                Assert.Equal(5D, CDec(linea("entradas")))
+                Assert.Equal(10D, CDec(linea("costo_entrada")))
+                Ctl(pantalla, "btnVerDocumento").PerformClick()
+                Assert.Equal(codigo, Tabla(pantalla, "gcDetalle").Rows(0)("codigo_producto"))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @id", "@id", id)
+            Ejecutar("DELETE FROM kardex WHERE idkardex = @id", "@id", id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ListasDeCompensacionesLiquidacionesYLetrasSeLlenanAlAbrir()
+        Dim glosa = "PRUEBA PF " & Now.Ticks
+        Dim idc = CInt(Ejecutar("INSERT INTO compensacion (fecha, glosa, importe, codigo_moneda) VALUES (@f, @g, 10, '01') RETURNING idcompensacion", "@f", Now.Date, "@g", glosa))
+        Dim idl = CInt(Ejecutar("INSERT INTO liquidacion (fecha, glosa, importe, codigo_moneda) VALUES (@f, @g, 20, '01') RETURNING idliquidacion", "@f", Now.Date, "@g", glosa))
+        Dim idr = CInt(Ejecutar("INSERT INTO credito (fecha, glosa, importe, codigo_moneda) VALUES (@f, @g, 30, '01') RETURNING idcredito", "@f", Now.Date, "@g", glosa))
+        Try
+            Using compensaciones As New Tran_Compensacion, liquidaciones As New Tran_Liquidacion
+                compensaciones.Show()
+                Assert.Single(Tabla(compensaciones, "GridControl1").Select("idcompensacion = " & idc))
+                liquidaciones.Show()
+                Pulsar(liquidaciones, "btnActualizar")
+                Assert.Single(Tabla(liquidaciones, "GridControl1").Select("idliquidacion = " & idl))
+            End Using
+            Using letras As New Tran_Documento_Letra_X_Cobrar
+                letras.Show()
+                Assert.Single(Tabla(letras, "GridControl1").Select("idcredito = " & idr))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM compensacion WHERE idcompensacion = @id", "@id", idc)
+            Ejecutar("DELETE FROM liquidacion WHERE idliquidacion = @id", "@id", idl)
+            Ejecutar("DELETE FROM credito WHERE idcredito = @id", "@id", idr)
+        End Try
+    End Sub
+
+    ''' <summary>The line dialog as Tran_Movimiento_Cuenta_Banco_Edit opens it: a line without account is refused; an edited line is written back.</summary>
+    <Fact>
+    Public Sub LineaNoRegistradaDeBancoSeGrabaEnSuBE()
+        Using nueva As New Tran_Movimiento_Cuenta_Banco_No_Registrado
+            nueva.Show()
+            Ctl(nueva, "btnGrabar").PerformClick()
+            Assert.NotEqual("1", nueva.Tag)
+        End Using
+        Dim dlg As New Tran_Movimiento_Cuenta_Banco_No_Registrado
+        dlg.Ingreso_Egreso = "E"
+        dlg.BE.Cuenta = "1212" : dlg.BE.Fecha_Emision = New Date(2020, 5, 4) : dlg.BE.Importe = 50 : dlg.BE.DH = "D" : dlg.BE.Glosa = "PAGO"
+        dlg.Show()
+        Ctl(dlg, "txtImporte").EditValue = 75
+        Ctl(dlg, "btnGrabar").PerformClick()
+        Assert.Equal("1", dlg.Tag)
+        Assert.Equal("1212", dlg.BE.Cuenta)
+        Assert.Equal("FACTURAS POR COBRAR EMITIDAS EN CARTERA", dlg.BE.Cuenta_Nombre)
+        Assert.Equal("PAGO", dlg.BE.Glosa)
+        Assert.Equal(75D, dlg.BE.Importe)
+        Assert.Equal(New Date(2020, 5, 4), dlg.BE.Fecha_Emision)
+    End Sub
+
+    <Fact>
+    Public Sub RecepcionDeCompraAbreElDocumentoGuardado()
+        Dim id = CInt(Ejecutar("INSERT INTO documentos_recepcion_cabecera (codigo_documento, documento, fecha_emision, fecha_vencimiento, fecha_recepcion, codigo_moneda, glosa) " &
+                               "VALUES ('01', 'F001-123', @f, @f, @f, '01', 'COMPRA PRUEBA') RETURNING codigo_recepcion", "@f", New Date(2021, 2, 3)))
+        Try
+            Using pantalla As New Tran_Documento_Recepcion_Compra_Edit
+                pantalla.Id_Registro = id
+                pantalla.Show()
+                Assert.Equal("COMPRA PRUEBA", Ctl(pantalla, "txtGlosa").EditValue)
+                Assert.Equal("123", Ctl(pantalla, "txtNumeroDocumento").EditValue)
+                Assert.Contains("# " & id, pantalla.Text)
+            End Using
+        Finally
+            Ejecutar("DELETE FROM documentos_recepcion_cabecera WHERE codigo_recepcion = @id", "@id", id)
+        End Try
+    End Sub
+
+End Class

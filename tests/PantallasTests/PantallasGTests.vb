@@ -1,0 +1,225 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+Imports TelviZo.BusinessLogic
+
+''' <summary>Edit screens of issue 10 whose events nobody handled (SucursalesEdit, HD_ClienteEdit, ClienteEdit,
+''' ClientesDatosComplementarios, Man_Documento_Edit, Man_SRI_Autorizacion_Edit, Man_Erp_Acceso_Edit, Transferencias_Parametro,
+''' ProductoAviosEdit, ReposicionesLocalEdit), opened as their callers open them, on data the test makes.</summary>
+Public Class PantallasGTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    Private Shared Function Ctl(pantalla As Form, nombre As String) As Object
+        Return pantalla.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(pantalla)
+    End Function
+
+    Private Shared Function Sql(texto As String, ParamArray valores() As Object) As Object
+        Using cn As New SqlConnection(General.Conexion()), cmd As New SqlCommand(texto, cn)
+            For i = 0 To valores.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(valores(i)), valores(i + 1))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub SucursalesEditGrabaElCambioYSusUsuarios()
+        Dim id = CInt(Sql("INSERT INTO m_sucursales (sucursal, idempresa, codigo_estado) VALUES ('SUC G', 1, '01') RETURNING idsucursal"))
+        Try
+            Using pantalla As New SucursalesEdit With {.Id = id}
+                pantalla.Show()
+                Assert.Equal("SUC G", Ctl(pantalla, "txtSucursal").EditValue)
+                Ctl(pantalla, "txtSucursal").EditValue = "SUC G2"
+                Ctl(pantalla, "TabControl1").SelectedTab = Ctl(pantalla, "tabUsuario")
+                Ctl(pantalla, "busUsuario").Codigo = "VENTAS"
+                Ctl(pantalla, "cmdAgregarU").PerformClick()
+                Ctl(pantalla, "btnGuardar").PerformClick()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+            Assert.Equal("SUC G2", Sql("SELECT sucursal FROM m_sucursales WHERE idsucursal = @i", "@i", id))
+            Assert.Equal("VENTAS", Sql("SELECT codigo_usuario FROM sucursal_usuario WHERE idsucursal = @i", "@i", id))
+        Finally
+            For Each t In {"sucursal_usuario", "sucursal_cuenta_banco", "sucursal_marca", "sucursales_ubicacion", "m_sucursales"}
+                Sql("DELETE FROM " & t & " WHERE idsucursal = @i", "@i", id)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HD_ClienteEditGrabaUnClienteNuevoYRechazaSuDocumentoRepetido()
+        Dim dni = (Now.Ticks Mod 90000000 + 10000000).ToString()
+        Try
+            For vez = 1 To 2
+                Using pantalla As New HD_ClienteEdit
+                    pantalla.Show()
+                    Ctl(pantalla, "txtNroDoc").EditValue = dni
+                    Ctl(pantalla, "txtApePaterno").EditValue = "ROJAS"
+                    Ctl(pantalla, "txtNombre").EditValue = "ANA"
+                    Ctl(pantalla, "btnGrabar").PerformClick()
+                    Assert.Equal(If(vez = 1, "1", Nothing), pantalla.Tag)
+                End Using
+            Next
+            Assert.Equal("ROJAS ANA", Sql("SELECT persona FROM persona WHERE numero_identidad = @n", "@n", dni))
+        Finally
+            For Each t In {"persona_tipo", "persona_contacto", "persona_canal", "persona_vendedor", "persona"}
+                Sql("DELETE FROM " & t & " WHERE idpersona IN (SELECT idpersona FROM persona WHERE numero_identidad = @n)", "@n", dni)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClienteEditCargaElClienteAlAbrirse()
+        Using pantalla As New ClienteEdit With {.Id_Registro = 3}
+            pantalla.Show()
+            Assert.Equal("12345678", Ctl(pantalla, "txtNroDoc").EditValue)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClientesDatosComplementariosGrabaLoQueLuegoCarga()
+        Try
+            Using pantalla As New ClientesDatosComplementarios With {.Idpersona = 4}
+                pantalla.Show()
+                Ctl(pantalla, "txtRepresentanteNombres").EditValue = "LUIS"
+                Ctl(pantalla, "chkMartes").Checked = True
+                Ctl(pantalla, "chkViernes").Checked = True
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Assert.Equal("LUIS", Clientes_BL.traerRepresentantesPorCliente(4).Nombres)
+            Assert.Equal("2,5", Clientes_BL.traerDistribucionesPorCliente(4).DiasVisita)
+        Finally
+            For Each t In {"cliente_referencia", "cliente_distribucion", "cliente_credito", "cliente_zonificacion"}
+                Sql("DELETE FROM " & t & " WHERE idpersona = 4")
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Man_Documento_EditDaAlTipoNuevoElCodigoSiguiente()
+        Dim siguiente = (CInt(Sql("SELECT MAX(CAST(codigo_documento AS int)) FROM documento WHERE codigo_documento ~ '^[0-9]+$'")) + 1).ToString("00")
+        Try
+            Using pantalla As New Man_Documento_Edit With {.Id_Registro = ""}
+                pantalla.Show()
+                Ctl(pantalla, "txtDesc").EditValue = "DOC G"
+                Ctl(pantalla, "chVenta").Checked = True
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Assert.Equal("S", Sql("SELECT flag_venta FROM documento WHERE codigo_documento = @c AND documento = 'DOC G'", "@c", siguiente))
+        Finally
+            Sql("DELETE FROM documento WHERE documento = 'DOC G'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Man_SRI_Autorizacion_EditGrabaYVuelveAAbrirLaAutorizacion()
+        Try
+            Using pantalla As New Man_SRI_Autorizacion_Edit With {.Codigo_Documento = "001", .Id_Registro = "", .Tipo_Identidad = "01"}
+                pantalla.Show()
+                Ctl(pantalla, "txtAutorizacion").EditValue = "G-999"
+                Ctl(pantalla, "txtDesde").EditValue = 1
+                Ctl(pantalla, "txtHasta").EditValue = 50
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Using pantalla As New Man_SRI_Autorizacion_Edit With {.Codigo_Documento = "001", .Id_Registro = "G-999"}
+                pantalla.Show()
+                Assert.Equal(50, CInt(Ctl(pantalla, "txtHasta").EditValue))
+            End Using
+        Finally
+            Sql("DELETE FROM sri_autorizacion WHERE autorizacion = 'G-999'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Man_Erp_Acceso_EditGrabaLosAccesosMarcados()
+        Dim antes = CInt(Sql("SELECT COALESCE(MAX(idacceso), 0) FROM erp_acceso"))
+        Try
+            Using pantalla As New Man_Erp_Acceso_Edit With {.Id_Registro = 0}
+                pantalla.Show()
+                Ctl(pantalla, "cbGrupo").EditValue = 2
+                Dim tb = DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable)
+                tb.Rows(0)("ok") = True
+                tb.Rows(1)("ok") = True
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM erp_acceso_detalle d JOIN erp_acceso a ON a.idacceso = d.idacceso WHERE a.idacceso > @a AND a.idgrupo = 2", "@a", antes)))
+        Finally
+            Sql("DELETE FROM erp_acceso_detalle WHERE idacceso > @a", "@a", antes)
+            Sql("DELETE FROM erp_acceso WHERE idacceso > @a", "@a", antes)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Transferencias_ParametroGrabaLaListaBlancaConSuSemana()
+        Dim fecha = New Date(Now.Year, 1, 9)
+        Try
+            Using pantalla As New Transferencias_Parametro
+                pantalla.Show()
+                Ctl(pantalla, "XtraTabControl1").SelectedTabPage = Ctl(pantalla, "ListaBlanca")
+                Ctl(pantalla, "deFecha").EditValue = fecha
+                Ctl(pantalla, "txtGlosa").EditValue = "FERIADO G"
+                Ctl(pantalla, "btnAgregar").PerformClick()
+                Ctl(pantalla, "btnGuardar").PerformClick()
+            End Using
+            Assert.Equal(DatePart(DateInterval.WeekOfYear, fecha, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1), CInt(Sql("SELECT semana FROM reposicion_lista_blanca WHERE glosa = 'FERIADO G'")))
+            Assert.True(CInt(Sql("SELECT COUNT(*) FROM reposicion_rol_pedido WHERE periodo = @p", "@p", Now.Year)) >= 52)
+        Finally
+            Sql("DELETE FROM reposicion_lista_blanca WHERE glosa = 'FERIADO G'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ProductoAviosEditGrabaElProductoNuevo()
+        Try
+            Using pantalla As New ProductoAviosEdit With {.Id_Registro = ""}
+                pantalla.Show()
+                Ctl(pantalla, "txtCodigo").EditValue = "AVG-001"
+                Ctl(pantalla, "txtDescripcion").EditValue = "BOTON G"
+                Ctl(pantalla, "btnGrabar").PerformClick()
+                Assert.Equal("AVG-001", pantalla.codigo_padre)
+            End Using
+            Assert.Equal("BOTON G", Sql("SELECT producto FROM producto WHERE codigo_producto = 'AVG-001'"))
+        Finally
+            Sql("DELETE FROM producto WHERE codigo_producto = 'AVG-001'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReposicionesLocalEditUnCornerVaConPersonaYNoConSucursal()
+        Using pantalla As New ReposicionesLocalEdit With {.idlocal = 2}
+            pantalla.Show()
+            Ctl(pantalla, "chkCorner").Checked = True
+            Assert.False(Ctl(pantalla, "cboSucursales").Enabled)
+            Assert.True(Ctl(pantalla, "cboPersona").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SolicitudesRecepcionMuestraLasLineasDeLaSolicitudYCancelaUnItem()
+        Dim id = CInt(Sql("INSERT INTO compras_solicitud_cabecera (numero_solicitud, fecha_solicitud, codigo_estado, flag_aprobado) VALUES (9, @f, '25', 'S') RETURNING idsolicitud", "@f", Today))
+        Sql("INSERT INTO compras_solicitud_detalle (idsolicitud, codigo_producto, cantidad_solicitada) VALUES (@i, 'SRG-1', 2), (@i, 'SRG-2', 3)", "@i", id)
+        Try
+            Using pantalla As New SolicitudesRecepcion
+                pantalla.Show()
+                Dim espera = Now.AddSeconds(30)
+                Do While Ctl(pantalla, "gcCabecera").DataSource Is Nothing AndAlso Now < espera
+                    Application.DoEvents()
+                Loop
+                Dim tb = DirectCast(Ctl(pantalla, "gcCabecera").DataSource, DataTable)
+                Ctl(pantalla, "gvCabecera").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idsolicitud = " & id)(0))
+                GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Ctl(pantalla, "gcCabecera"), {EventArgs.Empty})
+                Assert.Equal(2, DirectCast(Ctl(pantalla, "gcDetalle").DataSource, DataTable).Rows.Count)
+                Ctl(pantalla, "btnCancelaItem").PerformClick()
+            End Using
+            Assert.Equal("40", Sql("SELECT codigo_estado FROM compras_solicitud_detalle WHERE idsolicitud = @i AND codigo_producto = 'SRG-1'", "@i", id))
+        Finally
+            Sql("DELETE FROM compras_solicitud_detalle WHERE idsolicitud = @i", "@i", id)
+            Sql("DELETE FROM compras_solicitud_cabecera WHERE idsolicitud = @i", "@i", id)
+        End Try
+    End Sub
+
+End Class

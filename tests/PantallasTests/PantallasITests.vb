@@ -1,0 +1,157 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+
+''' <summary>Issue 10 (ComprasPorFamilia, Planeamiento_BA, ProductosOC) and the faults of PercepcionesEdit and
+''' AnalisisMayorista: the screens opened as their callers open them, on data the test makes.</summary>
+Public Class PantallasITests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    Private Shared Function Ctl(pantalla As Form, nombre As String) As Object
+        Return pantalla.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(pantalla)
+    End Function
+
+    Private Shared Function Ejecutar(sql As String, ParamArray valores() As Object) As Object
+        Using cn As New SqlConnection(General.Conexion()), cmd As New SqlCommand(sql, cn)
+            For i = 0 To valores.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(valores(i)), valores(i + 1))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Pumps the window's messages until the condition holds (the screens read on workers).</summary>
+    Private Shared Sub Esperar(condicion As Func(Of Boolean))
+        Dim limite = Now.AddSeconds(60)
+        Do Until condicion() OrElse Now > limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>An approved purchase order of today of the demo supplier, one line of 10 with 4 received; returns its id.</summary>
+    Private Shared Function Orden() As Integer
+        Dim id = CInt(Ejecutar("INSERT INTO compras_orden_cabecera (numero_orden, fecha_emision, idpersona, codigo_moneda, tipo_cambio, importe_total, flag_aprobado, codigo_estado) " &
+                               "VALUES (97001, @f, 2, '01', 1, 500, 'S', '03') RETURNING idorden", "@f", Now.Date))
+        Ejecutar("INSERT INTO compras_orden_detalle (idorden, secuencia, codigo_producto, cantidad, cantidad_atendida, importe_total, codigo_estado) " &
+                 "VALUES (@id, 1, '1000100001', 10, 4, 500, '03')", "@id", id)
+        Return id
+    End Function
+
+    Private Shared Sub BorrarOrden(id As Integer)
+        Ejecutar("DELETE FROM compras_orden_detalle WHERE idorden = @id", "@id", id)
+        Ejecutar("DELETE FROM compras_orden_cabecera WHERE idorden = @id", "@id", id)
+    End Sub
+
+    <Fact>
+    Public Sub PercepcionesEditAgregaElDocumentoYLoGuardaConSuPercepcion()
+        Dim doc = CInt(Ejecutar("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, " &
+                                "nombre, importe_total, codigo_moneda, codigo_estado, flag_pos) VALUES (1, 1, '01', 1, 89, 'F001-89', @f, 'CLIENTE PRUEBA', 1000, '01', '01', 'N') " &
+                                "RETURNING idtransaccion", "@f", New Date(2001, 5, 10)))
+        ' PercepcionesAdd is a dialog: when it shows, the document is searched and chosen as a user does.
+        Dim elegir As EventHandler = Sub(s, e)
+                                         Dim add = Application.OpenForms.OfType(Of PercepcionesAdd)().FirstOrDefault()
+                                         If add Is Nothing OrElse Not add.Visible Then Exit Sub
+                                         RemoveHandler Application.Idle, elegir
+                                         Ctl(add, "deFechaInicio").EditValue = New Date(2001, 5, 1)
+                                         Ctl(add, "deFechaFin").EditValue = New Date(2001, 5, 31)
+                                         Ctl(add, "btnBuscar").PerformClick()
+                                         Dim tb = DirectCast(Ctl(add, "GridControl1").DataSource, DataTable)
+                                         Ctl(add, "GridView1").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idtransaccion = " & doc)(0))
+                                         Ctl(add, "btnGrabar").PerformClick()
+                                     End Sub
+        Dim id As Integer = 0
+        Try
+            Using pantalla As New PercepcionesEdit
+                pantalla.Show()
+                AddHandler Application.Idle, elegir
+                Ctl(pantalla, "btnAgregar").PerformClick()
+                Dim linea = DirectCast(Ctl(pantalla, "gcPrincipal").DataSource, DataTable).Rows(0)
+                Assert.Equal("F001-89", linea("documento"))
+                Assert.Equal(doc, CInt(linea("idtransaccion_percepcion")))
+                Ctl(pantalla, "btnGuardar").PerformClick()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+            id = CInt(Ejecutar("SELECT MAX(idtransaccion) FROM detalle_documento WHERE idtransaccion_percepcion = @d", "@d", doc))
+            Using pantalla As New PercepcionesEdit With {.Id = id}
+                pantalla.Show()
+                Assert.Equal("F001-89", DirectCast(Ctl(pantalla, "gcPrincipal").DataSource, DataTable).Rows(0)("documento"))
+            End Using
+        Finally
+            RemoveHandler Application.Idle, elegir
+            Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", id)
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion IN (@id, @d)", "@id", id, "@d", doc)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnalisisMayoristaOfreceTodosLosVendedores()
+        Using pantalla As New AnalisisMayorista
+            pantalla.Show()
+            Dim tb = DirectCast(Ctl(pantalla, "cbVendedor").Properties.DataSource, DataTable)
+            Assert.Equal("TODOS VENDEDORES MAYORISTAS", tb.Rows(tb.Rows.Count - 1)("vendedor"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProductosOCMuestraLasLineasPorRecibirDeLaOrden()
+        Dim id = Orden()
+        Try
+            Using pantalla As New ProductosOC
+                pantalla.Show()
+                Dim tb = DirectCast(Ctl(pantalla, "gcCabecera").DataSource, DataTable)
+                Ctl(pantalla, "gvCabecera").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idorden = " & id)(0))
+                Dim gc = Ctl(pantalla, "gcCabecera")
+                gc.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(gc, {EventArgs.Empty})
+                Esperar(Function() Ctl(pantalla, "gcDetalle").DataSource IsNot Nothing)
+                Assert.Equal(6D, CDec(DirectCast(Ctl(pantalla, "gcDetalle").DataSource, DataTable).Rows(0)("porRecepcionar")))
+            End Using
+        Finally
+            BorrarOrden(id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ComprasPorFamiliaSumaLasComprasDelProveedor()
+        Dim id = Orden()
+        Try
+            Using pantalla As New ComprasPorFamilia
+                pantalla.Show()
+                Ctl(pantalla, "deFechaInicio").EditValue = Now.Date
+                Ctl(pantalla, "deFechaFin").EditValue = Now.Date
+                Ctl(pantalla, "btnBuscar").PerformClick()
+                Esperar(Function() Ctl(pantalla, "gcPrincipal").DataSource IsNot Nothing AndAlso Not Ctl(pantalla, "hiloDatos").IsBusy)
+                Dim tb = DirectCast(Ctl(pantalla, "gcPrincipal").DataSource, DataTable)
+                Assert.True(CDec(tb.Compute("SUM(importe)", "persona = 'PROVEEDOR DEMO S.A.C.'")) >= 500D)
+                Assert.True(Ctl(pantalla, "ccProveedores").Series.Count > 0)
+            End Using
+        Finally
+            BorrarOrden(id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PlaneamientoBAPasaLasLineasALaFaseSiguiente()
+        Dim plan = CInt(Ejecutar("INSERT INTO plan (titulo, codigo_estado) VALUES ('PLAN PRUEBA', '01') RETURNING idplan"))
+        Ejecutar("INSERT INTO plan_ba (idplan, fase, codigo_padre, unidades, codigo_estado) VALUES (@p, 1, 'PADRE-1', 12, '01')", "@p", plan)
+        Try
+            Using pantalla As New Planeamiento_BA With {.IdPlan = plan, .NroFase = 1, .Roles = "BRAND MANAGER BA", .EsEdicion = "S", .tipoEdicion = "F"}
+                pantalla.Show()
+                Ctl(pantalla, "btnCambiarFase").PerformClick()
+                Assert.Equal(2, pantalla.NroFase)
+            End Using
+            Assert.Equal("1:07,2:01", Ejecutar("SELECT STRING_AGG(CAST(fase AS varchar) || ':' || codigo_estado, ',' ORDER BY fase) FROM plan_fase WHERE idplan = @p", "@p", plan))
+            Assert.Equal(12, CInt(Ejecutar("SELECT unidades FROM plan_ba WHERE idplan = @p AND fase = 2", "@p", plan)))
+        Finally
+            Ejecutar("DELETE FROM plan_fase WHERE idplan = @p", "@p", plan)
+            Ejecutar("DELETE FROM plan_ba WHERE idplan = @p", "@p", plan)
+            Ejecutar("DELETE FROM plan WHERE idplan = @p", "@p", plan)
+        End Try
+    End Sub
+
+End Class
