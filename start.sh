@@ -10,6 +10,7 @@ bash stubs/RabbitMQ/start.sh
 bash stubs/WhatsApp/start.sh
 grep -o '/var/lib/telvizo/[^"]*' 006_MantenimientosWin/src/App.config | sort -u | xargs mkdir -p
 export MONO_IOMAP=all
+# The code writes and reads dates as dd/MM/yyyy, the regional setting of the machines it was made for (Peru).
 cd 006_MantenimientosWin/src/bin/Debug
-if [ -n "${DISPLAY:-}" ]; then exec mono MantenimientosWin.exe; fi
-exec xvfb-run -a -s "-screen 0 1280x1024x24" mono MantenimientosWin.exe
+if [ -n "${DISPLAY:-}" ]; then exec env LANG=es_PE.UTF-8 mono MantenimientosWin.exe; fi
+exec xvfb-run -a -s "-screen 0 1280x1024x24" env LANG=es_PE.UTF-8 mono MantenimientosWin.exe

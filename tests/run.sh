@@ -5,6 +5,7 @@
 set -u
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
+# Tests run as the program does (start.sh): dates as dd/MM/yyyy, the regional setting of Peru.
 dotnet build TelviZo.sln -nologo -v q -clp:ErrorsOnly || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/SqlServer/start.sh >/dev/null || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/RabbitMQ/start.sh || { echo "0 passed, 1 failed"; exit 1; }
@@ -18,7 +19,7 @@ passed=0; failed=0; status=0
 for dll in tests/*/bin/Debug/*Tests.dll; do
   name=$(basename "$dll" .dll)
   rm -f "/tmp/$name.xml"
-  (cd "$(dirname "$dll")" && timeout 900 mono "$runner" "$name.dll" -noshadow -parallel none -xml "/tmp/$name.xml") || status=1
+  (cd "$(dirname "$dll")" && LANG=es_PE.UTF-8 timeout 900 mono "$runner" "$name.dll" -noshadow -parallel none -xml "/tmp/$name.xml") || status=1
   [ -f "/tmp/$name.xml" ] || { failed=$((failed+1)); continue; }
   p=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -o 'passed="[0-9]*"' | grep -o '[0-9]*')
   f=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -oE ' (failed|errors)="[0-9]*"' | grep -o '[0-9]*' | awk '{s+=$1} END {print s+0}')

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Con_Estado_Cuenta_x_Cobrar
     Inherits DevExpress.XtraEditors.XtraForm
 

@@ -90,6 +90,8 @@ Partial Class EStaCuentaCliente
         Me.cboClientes.Size = New System.Drawing.Size(240, 22)
         Me.cbCaja.Location = New System.Drawing.Point(12, 130)
         Me.cbCaja.Name = "cbCaja"
+        Me.cbCaja.Properties.ValueMember = "indice"
+        Me.cbCaja.Properties.DisplayMember = "descripcion"
         Me.cbCaja.Size = New System.Drawing.Size(240, 22)
         Me.chkPendientes.Location = New System.Drawing.Point(272, 130)
         Me.chkPendientes.Name = "chkPendientes"

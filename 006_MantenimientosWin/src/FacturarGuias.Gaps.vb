@@ -62,15 +62,7 @@ Partial Public Class FacturarGuias
             Next
             TB.AcceptChanges()
 
-            ' The global discount and order data come from the focused order row. With no focused
-            ' row or a null value, the conversion throws and the Catch shows the error alert. The
-            ' discount is taken off the taxable subtotal only.
-            descuento_importe = CDec(gvPrincipal.GetFocusedRowCellValue("importe_descuento"))
-            flag_cola = gvPrincipal.GetFocusedRowCellValue("flag_cola")
-            numero_pedido = gvPrincipal.GetFocusedRowCellValue("numero_pedido")
-
-            subtotal -= descuento_importe
-            idpedido_tipo = gvPrincipal.GetFocusedRowCellValue("idpedido_tipo")
+            ' Guides carry no order header: no global discount, queue flag or order type.
 
 
             ' This is the tax contained in a tax-inclusive subtotal. For example, subtotal 118
@@ -79,7 +71,7 @@ Partial Public Class FacturarGuias
             total = subtotal + impuesto
 
             BE.IdTransaccion = 0
-            BE.IdSucursal = gvPrincipal.GetFocusedRowCellValue("idsucursal")
+            BE.IdSucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))
 
             ConfigurationManager.AppSettings.Set("idsucursal", BE.IdSucursal)
             ' Both settings are changed in memory for the whole process, not in the config file.
@@ -137,8 +129,7 @@ Partial Public Class FacturarGuias
             BE.importe_percepcion = IIf(txtImportePercepcion.EditValue = Nothing, 0.0, txtImportePercepcion.EditValue)
             BE.Flag_Venta_Personal = "N"
 
-            ' An empty porc_descuento on the focused order is stored as 0.
-            BE.Porc_Descuento = IIf(gvPrincipal.GetFocusedRowCellValue("porc_descuento").ToString = "", 0, gvPrincipal.GetFocusedRowCellValue("porc_descuento"))
+            BE.Porc_Descuento = 0
 
             ' Order type 7 marks a POS document. The same test decides the tax split for each line
             ' and for the header totals.
@@ -153,13 +144,12 @@ Partial Public Class FacturarGuias
             ' ends in the error alert.
             BE.Nombre = busCliente.Tabla.Rows(0)("persona").ToString.ToUpper
             BE.Identidad = busCliente.Tabla.Rows(0)("numero_identidad")
-            BE.Telefono = busCliente.Tabla.Rows(0)("movil")
-            BE.Correo_Electronico = busCliente.Tabla.Rows(0)("email1")
+            BE.Telefono = busCliente.Tabla.Rows(0)("telefono").ToString
+            BE.Correo_Electronico = busCliente.Tabla.Rows(0)("email1").ToString
             BE.Direccion = busCliente.Tabla.Rows(0)("direccion").ToString.ToUpper
             BE.Direccion_Entrega = busCliente.Tabla.Rows(0)("direccion").ToString.ToUpper
             BE.Flag_Precio_Imponible = chIncluyeIGV.EditValue
             BE.Flag_Afecta_Inventario = chAfectaInventario.EditValue
-            BE.Vales = gvPrincipal.GetFocusedRowCellValue("vales")
 
             BE.flag_PDF = "S"
             ' A warehouse is recorded only when inventory is affected, otherwise 0.
@@ -227,8 +217,8 @@ Partial Public Class FacturarGuias
                 Detalle.Descuento = Format(fila("descuento"), "n")
                 Detalle.Glosa = fila("obs")
                 Detalle.Flag_Titulo = fila("flag_titulo")
-                Detalle.idkardex = 0
-                Detalle.idpedido = CInt(gvPrincipal.GetFocusedRowCellValue("idpedido"))
+                Detalle.idkardex = fila("idkardex")
+                Detalle.idpedido = Val(fila("idpedido").ToString)
 
                 ' Tax on importe taken as a net amount, e.g. importe 90 with IGV 18 gives 16.2.
                 Dim importe_impuesto As Decimal
@@ -317,7 +307,6 @@ Partial Public Class FacturarGuias
 
             ' Both calls receive BE only after its header, details and totals are filled.
             Grabar_Kardex(BE)
-            movimientoDocumento(BE)
 
             BE_Vou = Nothing
             ' The selected currency must be in TBMonedas. If it is not, FirstOrDefault gives
@@ -338,6 +327,12 @@ Partial Public Class FacturarGuias
             BE.Numero_Documento += 1
 
             If rpta > 0 Then
+                ' The guides' lines invoiced now leave their remaining quantity.
+                Dim guias As New Kardex_BE With {.Detalles = New List(Of Kardex_BE.DetalleBE)}
+                For Each d In BE.Detalles
+                    guias.Detalles.Add(New Kardex_BE.DetalleBE With {.Idkardex = d.idkardex, .Codigo_Producto = d.Codigo_Producto, .Cantidad = d.Cantidad})
+                Next
+                Kardex_BL.movimientoKardex(guias, 0, rpta)
                 AlertControl1.Show(Me, "Nuevo Doc. Venta", "Se grabo el Doc. Venta", "Ok", My.Resources.ok)
                 txtNumero_documento.EditValue = ""
                 actualizar()
@@ -353,12 +348,7 @@ Partial Public Class FacturarGuias
 
     Public Sub Grabar_Kardex(ByVal BEx As Documento_Transaccion_BE)
         If chAfectaInventario.EditValue = "S" Then
-            Dim CorrPed As String
-            If (gvPrincipal.GetFocusedRowCellValue("IDORDER").ToString <> "") Then
-                CorrPed = " | " & BE.Abreviado_documento & " " & BE.Numero_Serie.ToString("000") & "-" & BE.Numero_Documento.ToString("000000")
-            Else
-                CorrPed = " | " & BE.Abreviado_documento & " " & BE.Numero_Serie.ToString("000") & "-" & BE.Numero_Documento.ToString("000000")
-            End If
+            Dim CorrPed As String = " | " & BE.Abreviado_documento & " " & BE.Numero_Serie.ToString("000") & "-" & BE.Numero_Documento.ToString("000000")
 
             BE_Kardex.Glosa += CorrPed
 
@@ -384,7 +374,6 @@ Partial Public Class FacturarGuias
             BE_Kardex.Tipo_Persona = 1
             BE_Kardex.IdPersona = busCliente.Codigo
             BE_Kardex.Nombre = BE.Nombre
-            BE_Kardex.IDORDER = gvPrincipal.GetFocusedRowCellValue("IDORDER")
             BE_Kardex.Glosa = glosaDoc
             BE_Kardex.IdMovimiento = cbMovimiento.EditValue
             BE_Kardex.Codigo_Moneda = cbMoneda.EditValue
@@ -421,61 +410,12 @@ Partial Public Class FacturarGuias
                     detKardex.Cantidad_Atendida_Orden_Compra = 0.00
                     detKardex.IdRequerimiento = 0
                     detKardex.Cantidad_Atendida_Requerimiento = 0.00
-                    detKardex.idpedido = gvPrincipal.GetFocusedRowCellValue("idpedido")
+                    detKardex.idpedido = det.idpedido
                     lstDetallesKardex.Add(detKardex)
                 End If
             Next
             BE_Kardex.Detalles = lstDetallesKardex
         End If
-    End Sub
-
-    Public Sub movimientoDocumento(ByVal BEx As Documento_Transaccion_BE)
-        ' The gateway name is compared in upper case, so any casing of "mercado_pago" matches.
-        Dim MODOPAGO As String = gvPrincipal.GetFocusedRowCellValue("payment_gateway").ToString.ToUpper
-        If MODOPAGO = "MERCADO_PAGO" Then
-            Dim movBE As New Documento_Transaccion_BE.MovimientoBE
-            Dim dtBanco As DataTable = Cuenta_Banco_BL.Listar_Todos("a.idsucursal=" & CInt(ConfigurationManager.AppSettings("idsucursal")))
-
-            Dim codBanco As String = String.Empty
-            Dim codCuenta As String = String.Empty
-
-            ' When the branch has no bank account, the bank and account codes stay empty and the
-            ' movement is still built.
-            If dtBanco.Rows.Count > 0 Then
-                codBanco = dtBanco.Rows(0).Item("codigo_banco")
-                codCuenta = dtBanco.Rows(0).Item("cuenta_banco")
-            End If
-
-
-            ' The list is replaced on every call, so it only ever holds this one movement.
-            BEmovimiento = New List(Of Documento_Transaccion_BE.MovimientoBE)
-            movBE.codigo_banco = codBanco
-            movBE.codigo_moneda = cbMoneda.EditValue
-            movBE.cuenta_banco = codCuenta
-            movBE.importe = BEx.Importe_Total
-            movBE.iddistribucion = 0
-            movBE.fecha = Now.Date
-            movBE.idtransaccion = 0
-            movBE.tipo_cambio = txtTipoCambio.EditValue
-            movBE.codigo_estado = "01"
-            movBE.flag_cancelacion_auto = "S"
-            movBE.flag_pos = "N"
-            movBE.idauditoria = 0
-            ' Only currencies "01" and "02" fill both amounts. For example, a total of 100 at rate
-            ' 3.5 in "01" gives 28.57 in the other currency. Any other code leaves them unset.
-            If cbMoneda.EditValue = "01" Then
-                movBE.importe_mn = BEx.Importe_Total
-                movBE.importe_me = BEx.Importe_Total / txtTipoCambio.EditValue
-            ElseIf cbMoneda.EditValue = "02" Then
-                movBE.importe_mn = BEx.Importe_Total * txtTipoCambio.EditValue
-                movBE.importe_me = BEx.Importe_Total
-            End If
-            movBE.codigo_forma_pagoventa = "019"
-            movBE.flag_predeterminado = "S"
-            BEmovimiento.Add(movBE)
-
-        End If
-
     End Sub
 
     Public Function Validar_Cabecera() As Boolean
@@ -547,7 +487,7 @@ Partial Public Class FacturarGuias
         End If
 
         ' Motive "01" also requires the warehouse document number.
-        If (cboMotivo.EditValue = "01" And (txtNumero_documento.EditValue.ToString = Nothing Or txtNumero_documento.EditValue.ToString = "")) Then
+        If (cboMotivo.EditValue = "01" AndAlso (txtNumero_documento.EditValue.ToString = Nothing Or txtNumero_documento.EditValue.ToString = "")) Then
             AlertControl1.Show(Me, "Denegado", "Debe indicar Nro Serie.", "", My.Resources.problema)
             txtNumero_documento.Focus()
             Return False

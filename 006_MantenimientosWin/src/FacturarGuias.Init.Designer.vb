@@ -514,6 +514,16 @@ Partial Class FacturarGuias
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         ' Key and text columns of the lookups, as the sibling screens' designers give them.
+        Me.busCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Entidad_SegunAcceso
+        Me.busCliente2.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Entidad_SegunAcceso
+        Me.busDocumento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.DOCUMENTO_EMISION
+        Me.cboVendedor.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.VENDEDORES
+        Me.chIncluyeIGV.Properties.ValueChecked = "N"
+        Me.chIncluyeIGV.Properties.ValueUnchecked = "S"
+        Me.chAfectaInventario.Properties.ValueChecked = "S"
+        Me.chAfectaInventario.Properties.ValueUnchecked = "N"
+        Me.chIncluyeIGV.EditValue = "N"
+        Me.chAfectaInventario.EditValue = "N"
         Me.cbFormaPago.Properties.ValueMember = "codigo_forpag"
         Me.cbFormaPago.Properties.DisplayMember = "forma_pago"
         Me.cboEmpresas.Properties.ValueMember = "idempresa"

@@ -1,5 +1,12 @@
 ﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
 Partial Class FacturarPedidosLinio
+    Friend WithEvents colDetCodigo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDetProducto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDetCantidad As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDetAtendida As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDetAtender As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDetImporte As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDetEmpresa As DevExpress.XtraGrid.Columns.GridColumn
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
@@ -606,6 +613,38 @@ Partial Class FacturarPedidosLinio
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
+        ' The order's lines: the columns the code reads and filters (the company with its lookup).
+        Me.colDetCodigo = New DevExpress.XtraGrid.Columns.GridColumn() With {.FieldName = "codigo_producto", .Caption = "Codigo", .Visible = True}
+        Me.colDetProducto = New DevExpress.XtraGrid.Columns.GridColumn() With {.FieldName = "producto", .Caption = "Producto", .Visible = True}
+        Me.colDetCantidad = New DevExpress.XtraGrid.Columns.GridColumn() With {.FieldName = "cantidad", .Caption = "Cantidad", .Visible = True}
+        Me.colDetAtendida = New DevExpress.XtraGrid.Columns.GridColumn() With {.FieldName = "cantidad_atendida", .Caption = "Atendida", .Visible = True}
+        Me.colDetAtender = New DevExpress.XtraGrid.Columns.GridColumn() With {.FieldName = "atender_ahora", .Caption = "Atender Ahora", .Visible = True}
+        Me.colDetImporte = New DevExpress.XtraGrid.Columns.GridColumn() With {.FieldName = "importe", .Caption = "Importe", .Visible = True}
+        Me.colDetEmpresa = New DevExpress.XtraGrid.Columns.GridColumn() With {.FieldName = "idempresa", .Caption = "Empresa", .Visible = True}
+        Me.colDetEmpresa.ColumnEdit = Me.cbEmpresa
+        Me.gvDetalle.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colDetCodigo, Me.colDetProducto, Me.colDetCantidad, Me.colDetAtendida, Me.colDetAtender, Me.colDetImporte, Me.colDetEmpresa})
+        ' Key and text columns of the lookups, as the sibling screens' designers give them.
+        Me.cbFormaPago.Properties.ValueMember = "codigo_forpag"
+        Me.cbFormaPago.Properties.DisplayMember = "forma_pago"
+        Me.cboEmpresas.Properties.ValueMember = "idempresa"
+        Me.cboEmpresas.Properties.DisplayMember = "empresa"
+        Me.cboSeriesAlmacen.Properties.ValueMember = "numero_serie"
+        Me.cboSeriesAlmacen.Properties.DisplayMember = "serie"
+        Me.cbMovimiento.Properties.ValueMember = "idmovimiento"
+        Me.cbMovimiento.Properties.DisplayMember = "movimiento_almacen"
+        Me.cboMotivo.Properties.ValueMember = "codigo_motivo"
+        Me.cboMotivo.Properties.DisplayMember = "motivo"
+        Me.busAlmacen.Properties.ValueMember = "idalmacen"
+        Me.busAlmacen.Properties.DisplayMember = "almacen"
+        Me.cbSerie.Properties.ValueMember = "numero_serie"
+        Me.cbSerie.Properties.DisplayMember = "serie"
+        Me.cbMoneda.Properties.ValueMember = "codigo_moneda"
+        Me.cbMoneda.Properties.DisplayMember = "moneda"
+        Me.cbEmpresa.ValueMember = "idempresa"
+        Me.cbEmpresa.DisplayMember = "empresa"
+        Me.cboOferta.ValueMember = "idoferta"
+        Me.cboOferta.DisplayMember = "oferta"
+        Me.rgDocumentoAlmacen.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("005", "Guia de Remision"), New DevExpress.XtraEditors.Controls.RadioGroupItem("008", "Salida de Mercaderia")})
         Me.ClientSize = New System.Drawing.Size(784, 2600)
         Me.Name = "FacturarPedidosLinio"
         Me.Text = "Facturar Pedidos Linio"

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Man_Plantilla_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ParteEntradaDirecta
     Inherits DevExpress.XtraEditors.XtraForm
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Rpt_Documentos_Fondo_Garantia
     Inherits DevExpress.XtraReports.UI.XtraReport
 

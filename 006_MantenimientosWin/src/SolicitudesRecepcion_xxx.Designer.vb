@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class SolicitudesRecepcion_xxx
     Inherits DevExpress.XtraEditors.XtraForm
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Tran_Chequera_Item_Registrado
     Inherits DevExpress.XtraEditors.XtraForm
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Tran_Documento_Recepcion_Programacion_Registrado_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 

@@ -71,15 +71,34 @@ Public Class ConsultasVentasCaja_BL
         Return Datos.Tabla(Lineas & " AND l.porcentaje_descuento > 0 ORDER BY c.documento", "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1))
     End Function
 
-    ''' <summary>The customer's documents between the dates on the register and what each still owes; Filtro is given SQL over alias a.</summary>
+    ''' <summary>The customer's (0: all) documents between the dates on the register, with the columns the statement screen formats and one
+    ''' column per payment form present and currency (code_S soles, code_D dollars); credit notes count negative; Filtro is given SQL over alias a.</summary>
     Public Shared Function estadoCuentaCliente(ByVal Codigo_Banco As Object, ByVal Cuenta_Banco As Object, ByVal Desde As Object, ByVal Hasta As Object,
                                                ByVal IdPersona As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla("SELECT a.idtransaccion, a.codigo_movimiento_caja, a.fecha_documento AS fecha, d.abreviado AS tipo_documento, a.documento, a.idpersona, a.nombre, " &
-            "a.codigo_moneda, a.importe_total, COALESCE(p.pagado, 0) AS importe_pagado, a.importe_total - COALESCE(p.pagado, 0) AS saldo, a.flag_venta_credito, a.codigo_estado, e.estado " &
-            "FROM cabecera_documento a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
-            "LEFT JOIN (SELECT idtransaccion, SUM(importe_total) AS pagado FROM movimiento_caja_venta WHERE codigo_forma_pagoventa <> '017' GROUP BY idtransaccion) p ON p.idtransaccion = a.idtransaccion " &
-            "WHERE a.codigo_banco = @b AND a.cuenta_banco = @c AND a.fecha_documento >= @d AND a.fecha_documento < @h AND (@p = 0 OR a.idpersona = @p)" & Datos.Filtro(Filtro) &
-            " ORDER BY a.fecha_documento", "@b", CStr(If(Codigo_Banco, "")), "@c", CStr(If(Cuenta_Banco, "")), "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@p", CInt(Val(If(IdPersona, 0))))
+        Dim par As New List(Of Object)({"@b", CStr(If(Codigo_Banco, "")), "@c", CStr(If(Cuenta_Banco, "")), "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@p", CInt(Val(If(IdPersona, 0)))})
+        Dim donde = " WHERE a.codigo_banco = @b AND a.cuenta_banco = @c AND a.fecha_documento >= @d AND a.fecha_documento < @h AND (@p = 0 OR a.idpersona = @p)" & Datos.Filtro(Filtro)
+        Const Sg As String = "CASE WHEN a.flag_notacredito = 'S' THEN -1 ELSE 1 END * "
+        Dim pagos As New Text.StringBuilder, cols As New Text.StringBuilder, i = 0
+        For Each r As DataRow In Datos.Tabla("SELECT DISTINCT m.codigo_forma_pagoventa FROM movimiento_caja_venta m JOIN cabecera_documento a ON a.idtransaccion = m.idtransaccion" &
+                                             donde & " ORDER BY m.codigo_forma_pagoventa", par.ToArray()).Rows
+            Dim cod = CStr(r(0)).Trim()
+            If Not Text.RegularExpressions.Regex.IsMatch(cod, "^\w+$") Then Continue For
+            i += 1 : par.AddRange({"@f" & i, cod})
+            pagos.AppendFormat(", SUM(CASE WHEN codigo_forma_pagoventa = @f{0} AND COALESCE(codigo_moneda, '01') <> '02' THEN importe_total ELSE 0 END) AS ""{1}_S"", " &
+                               "SUM(CASE WHEN codigo_forma_pagoventa = @f{0} AND codigo_moneda = '02' THEN importe_me ELSE 0 END) AS ""{1}_D""", i, cod)
+            cols.AppendFormat(", {0}COALESCE(g.""{1}_S"", 0) AS ""{1}_S"", {0}COALESCE(g.""{1}_D"", 0) AS ""{1}_D""", Sg, cod)
+        Next
+        Return Datos.Booleano(Datos.Tabla("SELECT a.codigo_movimiento_caja, a.documento AS ""Documento"", a.fecha_documento AS ""Fecha"", COALESCE(a.nombre, p.persona) AS ""Auxiliar"", " &
+            "mo.abreviado AS ""Mon."", e.estado AS ""Estado"", v.persona AS ""Vendedor"", CAST(a.fecha_creacion AS time(0)) AS ""Hora"", a.usuario_creacion AS ""Creado por"", " &
+            "a.motivo_anulacion AS ""Motivo Anulacion"", " & Sg & "a.importe_total AS ""Total"", " & Sg & "COALESCE(l.cantidad, 0) AS ""Cant."", " & Sg & "a.importe_afecto AS ""Afecto"", " &
+            Sg & "a.importe_inafecto AS ""Inafecto"", " & Sg & "a.importe_impuesto AS ""Impuesto"", a.tipo_cambio AS ""T.C."", " &
+            "CASE WHEN a.flag_docmanual = 'S' THEN 'N' ELSE 'S' END AS ""Ticket"", a.flag_venta_personal AS ""Vta.Per."", " & Sg & "a.importe_acuenta AS ""ACuenta"", " &
+            "g.codigo_gift, CASE WHEN a.importe_acuenta > 0 AND a.importe_acuenta < a.importe_total THEN 'S' ELSE 'N' END AS flag_adelanto" & cols.ToString() &
+            " FROM cabecera_documento a LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN moneda mo ON mo.codigo_moneda = a.codigo_moneda " &
+            "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado LEFT JOIN persona v ON v.idpersona = a.idvendedor " &
+            "LEFT JOIN (SELECT idtransaccion, SUM(cantidad) AS cantidad FROM detalle_documento GROUP BY idtransaccion) l ON l.idtransaccion = a.idtransaccion " &
+            "LEFT JOIN (SELECT idtransaccion, MAX(gift_card) AS codigo_gift" & pagos.ToString() & " FROM movimiento_caja_venta GROUP BY idtransaccion) g ON g.idtransaccion = a.idtransaccion" &
+            donde & " ORDER BY a.fecha_documento, a.codigo_movimiento_caja", par.ToArray()), "Ticket", "Vta.Per.")
     End Function
 
     ''' <summary>Lines sold of the brand (0: all) between the dates and hours ("HH:mm").</summary>

@@ -7,7 +7,7 @@ Public Class Empresa_BL
 
     ''' <summary>Active companies for combos (idempresa, empresa, abreviado, ruc); Filtro is given SQL.</summary>
     Public Shared Function Lista_CB(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT idempresa, empresa, abreviado, ruc FROM empresa WHERE codigo_estado = '01'" & Datos.Filtro(Filtro) & " ORDER BY empresa")
+        Return Datos.Tabla("SELECT idempresa, empresa, abreviado, ruc, flag_default, flag_agente_percepcion FROM empresa WHERE codigo_estado = '01'" & Datos.Filtro(Filtro) & " ORDER BY empresa")
     End Function
 
     Public Shared Function Listar_Todos() As DataTable

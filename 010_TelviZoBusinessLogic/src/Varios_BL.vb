@@ -4,7 +4,7 @@ Public Class Varios_BL
 
     ''' <summary>Currencies for combos (codigo_moneda, moneda, abreviado); Excluir leaves one currency out; Filtro is given SQL.</summary>
     Public Shared Function ListaCBMonedas(ByVal Excluir As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT codigo_moneda, moneda, abreviado FROM moneda WHERE codigo_estado = '01' AND codigo_moneda <> @x" & Datos.Filtro(Filtro) &
+        Return Datos.Tabla("SELECT codigo_moneda, moneda, abreviado, codigo_sunat FROM moneda WHERE codigo_estado = '01' AND codigo_moneda <> @x" & Datos.Filtro(Filtro) &
                            " ORDER BY codigo_moneda", "@x", CStr(If(IsDBNull(Excluir), "", If(Excluir, ""))))
     End Function
 

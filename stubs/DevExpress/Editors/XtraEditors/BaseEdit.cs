@@ -1,6 +1,6 @@
 // Stand-in for DevExpress.XtraEditors.BaseEdit and TextEdit: a WinForms Control hosting a plain inner control.
 // EditValue and the inner control stay in step both ways; EditValueChanging/EditValueChanged fire on every change,
-// key, click and focus events of the inner control are raised by the editor itself.
+// except while initializing (BeginInit..EndInit); key, click and focus events of the inner control are raised by the editor itself.
 using System;
 using System.ComponentModel;
 using System.Drawing;
@@ -27,8 +27,9 @@ namespace DevExpress.XtraEditors
 
     public abstract class BaseEdit : BaseControl, ISupportInitialize
     {
-        void ISupportInitialize.BeginInit() { }
-        void ISupportInitialize.EndInit() { }
+        int loading;
+        void ISupportInitialize.BeginInit() => loading++;
+        void ISupportInitialize.EndInit() => loading--;
         RepositoryItem properties;
         object editValue, oldEditValue;
         bool fromInner;
@@ -123,7 +124,8 @@ namespace DevExpress.XtraEditors
         public bool AutoSizeInLayoutControl { get; set; }
         public virtual bool ReadOnly { get => properties.ReadOnly; set => properties.ReadOnly = value; }
         public string ErrorText { get; set; }
-        public bool IsInitializing => false;
+        /// <summary>True between BeginInit and EndInit (of the editor or its Properties): change events are held back.</summary>
+        public bool IsInitializing => loading > 0 || properties.IsLoading;
 
         public event EventHandler EditValueChanged;
         public event ChangingEventHandler EditValueChanging;
@@ -133,12 +135,12 @@ namespace DevExpress.XtraEditors
         {
             if (value is DBNull && editValue == null || Equals(editValue, value)) { if (!Syncing) UpdateDisplay(); return true; }
             var ch = new ChangingEventArgs(editValue, value);
-            OnEditValueChanging(ch);
+            if (!IsInitializing) OnEditValueChanging(ch);
             if (ch.Cancel) { UpdateDisplay(); return false; }
             oldEditValue = editValue;
             editValue = ch.NewValue;
             if (!Syncing) UpdateDisplay();
-            OnEditValueChanged(EventArgs.Empty);
+            if (!IsInitializing) OnEditValueChanged(EventArgs.Empty);
             return true;
         }
 

@@ -83,8 +83,10 @@ namespace DevExpress.XtraEditors.Repository
             EditFormat.FormatType = item.EditFormat.FormatType; EditFormat.FormatString = item.EditFormat.FormatString;
         }
 
-        public void BeginInit() { }
-        public void EndInit() { }
+        int loading;
+        public void BeginInit() => loading++;
+        public void EndInit() => loading--;
+        public bool IsLoading => loading > 0;
         public void BeginUpdate() { }
         public void EndUpdate() { OnPropertiesChanged(); }
     }

@@ -222,14 +222,15 @@ namespace DevExpress.XtraGrid
                 CloseEditor(false);
                 if (Table.IsCurrentCellInEditMode) Table.CancelEdit();
                 var now = v.VisibleColumns.ToList();
-                if (!now.SequenceEqual(columns) || Table.Columns.Count != now.Count)
+                // A Boolean column shows checkboxes: built again once the bound data tells a column's type.
+                if (!now.SequenceEqual(columns) || Table.Columns.Count != now.Count
+                    || now.Where((c, i) => IsCheck(v, c) != Table.Columns[i] is DataGridViewCheckBoxColumn).Any())
                 {
                     Table.Columns.Clear();
                     columns = now;
                     foreach (var c in columns)
                     {
-                        Type t = Nullable.GetUnderlyingType(v.GetColumnType(c)) ?? v.GetColumnType(c);
-                        DataGridViewColumn dc = t == typeof(bool) ? (DataGridViewColumn)new DataGridViewCheckBoxColumn()
+                        DataGridViewColumn dc = IsCheck(v, c) ? (DataGridViewColumn)new DataGridViewCheckBoxColumn()
                             : new DataGridViewTextBoxColumn { ValueType = typeof(string) };
                         dc.HeaderText = c.Caption;
                         dc.Width = Math.Max(20, c.Width);
@@ -256,6 +257,8 @@ namespace DevExpress.XtraGrid
             finally { sync--; }
             FocusRow(v, v.FocusedRowHandle);
         }
+
+        static bool IsCheck(ColumnView v, GridColumn c) => (Nullable.GetUnderlyingType(v.GetColumnType(c)) ?? v.GetColumnType(c)) == typeof(bool);
 
         internal void FocusRow(ColumnView v, int rowHandle)
         {

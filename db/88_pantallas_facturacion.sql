@@ -1,0 +1,8 @@
+-- Reasons of the invoice documents FacturarGuias uses to invoice dispatch guides (the guide already moved the stock).
+INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, abreviado, flag_predeterminado, flag_contra_guia) VALUES
+    ('001', '02', 'VENTA CONTRA GUIA', 'VCG', 'S', 'S'), ('068', '02', 'VENTA CONTRA GUIA', 'VCG', 'S', 'S')
+ON CONFLICT DO NOTHING;
+
+-- The currencies' SUNAT (ISO 4217) code, which the invoicing screens read from the currency list.
+ALTER TABLE mb_demo.moneda ADD COLUMN IF NOT EXISTS codigo_sunat varchar(3);
+UPDATE mb_demo.moneda SET codigo_sunat = CASE codigo_moneda WHEN '01' THEN 'PEN' WHEN '02' THEN 'USD' END WHERE codigo_sunat IS NULL;
