@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
 Imports TelviZo.BusinessLogic
@@ -12,20 +10,6 @@ Public Class PantallasCTests
     Public Sub New()
         Entorno.Iniciar()
     End Sub
-
-    Private Shared Function Ctl(pantalla As Form, nombre As String) As Object
-        Return pantalla.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(pantalla)
-    End Function
-
-    Private Shared Function Ejecutar(sql As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlConnection(General.Conexion()), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1 Step 2
-                cmd.Parameters.AddWithValue(CStr(valores(i)), valores(i + 1))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Function Almacen(nombre As String) As Integer
         Return CInt(Ejecutar("INSERT INTO almacen (almacen, idsucursal) VALUES (@n, 1) RETURNING idalmacen", "@n", nombre))

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
@@ -63,16 +62,11 @@ Public Class PantallasETests
 
     ''' <summary>A manual document of the type, series 7, dated now, with balance; its number.</summary>
     Private Shared Function NuevoDocumento(codigo As String) As Integer
-        Using cn As New SqlConnection(General.Conexion()), cm As New SqlCommand("INSERT INTO cabecera_documento (codigo_documento, numero_serie, numero_documento, documento, " &
-            "fecha_documento, importe_total, codigo_estado, flag_docmanual) VALUES (@c, 7, @n, @d, CURRENT_TIMESTAMP, 50, '09', 'S')", cn)
-            Dim numero = New Random().Next(100000, 999999)
-            cm.Parameters.AddWithValue("@c", codigo)
-            cm.Parameters.AddWithValue("@n", numero)
-            cm.Parameters.AddWithValue("@d", "007-" & numero.ToString("0000000"))
-            cn.Open()
-            cm.ExecuteNonQuery()
-            Return numero
-        End Using
+        Dim numero = New Random().Next(100000, 999999)
+        Ejecutar("INSERT INTO cabecera_documento (codigo_documento, numero_serie, numero_documento, documento, " &
+                 "fecha_documento, importe_total, codigo_estado, flag_docmanual) VALUES (@c, 7, @n, @d, CURRENT_TIMESTAMP, 50, '09', 'S')",
+                 "@c", codigo, "@n", numero, "@d", "007-" & numero.ToString("0000000"))
+        Return numero
     End Function
 
     ''' <summary>Shows the dialog modally; once it is up runs buscar, waits for the grid's rows, keeps their values of

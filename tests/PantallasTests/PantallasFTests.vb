@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
 
@@ -10,23 +8,8 @@ Public Class PantallasFTests
         Entorno.Iniciar()
     End Sub
 
-    ''' <summary>A control or bar item of the screen (its designer's fields are Friend).</summary>
-    Private Shared Function Ctl(pantalla As Form, nombre As String) As Object
-        Return pantalla.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(pantalla)
-    End Function
-
     Private Shared Function Tabla(pantalla As Form, control As String) As DataTable
         Return DirectCast(Ctl(pantalla, control).DataSource, DataTable)
-    End Function
-
-    Private Shared Function Ejecutar(sql As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlConnection(General.Conexion()), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1 Step 2
-                cmd.Parameters.AddWithValue(CStr(valores(i)), valores(i + 1))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
     End Function
 
     ''' <summary>Presses the bar button and waits, pumping the window's messages, until the screen's worker gives the button back.</summary>

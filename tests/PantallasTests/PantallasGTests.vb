@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
@@ -13,23 +12,9 @@ Public Class PantallasGTests
         Entorno.Iniciar()
     End Sub
 
-    Private Shared Function Ctl(pantalla As Form, nombre As String) As Object
-        Return pantalla.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(pantalla)
-    End Function
-
-    Private Shared Function Sql(texto As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlConnection(General.Conexion()), cmd As New SqlCommand(texto, cn)
-            For i = 0 To valores.Length - 1 Step 2
-                cmd.Parameters.AddWithValue(CStr(valores(i)), valores(i + 1))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     <Fact>
     Public Sub SucursalesEditGrabaElCambioYSusUsuarios()
-        Dim id = CInt(Sql("INSERT INTO m_sucursales (sucursal, idempresa, codigo_estado) VALUES ('SUC G', 1, '01') RETURNING idsucursal"))
+        Dim id = CInt(Ejecutar("INSERT INTO m_sucursales (sucursal, idempresa, codigo_estado) VALUES ('SUC G', 1, '01') RETURNING idsucursal"))
         Try
             Using pantalla As New SucursalesEdit With {.Id = id}
                 pantalla.Show()
@@ -41,11 +26,11 @@ Public Class PantallasGTests
                 Ctl(pantalla, "btnGuardar").PerformClick()
                 Assert.Equal("1", pantalla.Tag)
             End Using
-            Assert.Equal("SUC G2", Sql("SELECT sucursal FROM m_sucursales WHERE idsucursal = @i", "@i", id))
-            Assert.Equal("VENTAS", Sql("SELECT codigo_usuario FROM sucursal_usuario WHERE idsucursal = @i", "@i", id))
+            Assert.Equal("SUC G2", Ejecutar("SELECT sucursal FROM m_sucursales WHERE idsucursal = @i", "@i", id))
+            Assert.Equal("VENTAS", Ejecutar("SELECT codigo_usuario FROM sucursal_usuario WHERE idsucursal = @i", "@i", id))
         Finally
             For Each t In {"sucursal_usuario", "sucursal_cuenta_banco", "sucursal_marca", "sucursales_ubicacion", "m_sucursales"}
-                Sql("DELETE FROM " & t & " WHERE idsucursal = @i", "@i", id)
+                Ejecutar("DELETE FROM " & t & " WHERE idsucursal = @i", "@i", id)
             Next
         End Try
     End Sub
@@ -64,10 +49,10 @@ Public Class PantallasGTests
                     Assert.Equal(If(vez = 1, "1", Nothing), pantalla.Tag)
                 End Using
             Next
-            Assert.Equal("ROJAS ANA", Sql("SELECT persona FROM persona WHERE numero_identidad = @n", "@n", dni))
+            Assert.Equal("ROJAS ANA", Ejecutar("SELECT persona FROM persona WHERE numero_identidad = @n", "@n", dni))
         Finally
             For Each t In {"persona_tipo", "persona_contacto", "persona_canal", "persona_vendedor", "persona"}
-                Sql("DELETE FROM " & t & " WHERE idpersona IN (SELECT idpersona FROM persona WHERE numero_identidad = @n)", "@n", dni)
+                Ejecutar("DELETE FROM " & t & " WHERE idpersona IN (SELECT idpersona FROM persona WHERE numero_identidad = @n)", "@n", dni)
             Next
         End Try
     End Sub
@@ -94,14 +79,14 @@ Public Class PantallasGTests
             Assert.Equal("2,5", Clientes_BL.traerDistribucionesPorCliente(4).DiasVisita)
         Finally
             For Each t In {"cliente_referencia", "cliente_distribucion", "cliente_credito", "cliente_zonificacion"}
-                Sql("DELETE FROM " & t & " WHERE idpersona = 4")
+                Ejecutar("DELETE FROM " & t & " WHERE idpersona = 4")
             Next
         End Try
     End Sub
 
     <Fact>
     Public Sub Man_Documento_EditDaAlTipoNuevoElCodigoSiguiente()
-        Dim siguiente = (CInt(Sql("SELECT MAX(CAST(codigo_documento AS int)) FROM documento WHERE codigo_documento ~ '^[0-9]+$'")) + 1).ToString("00")
+        Dim siguiente = (CInt(Ejecutar("SELECT MAX(CAST(codigo_documento AS int)) FROM documento WHERE codigo_documento ~ '^[0-9]+$'")) + 1).ToString("00")
         Try
             Using pantalla As New Man_Documento_Edit With {.Id_Registro = ""}
                 pantalla.Show()
@@ -109,9 +94,9 @@ Public Class PantallasGTests
                 Ctl(pantalla, "chVenta").Checked = True
                 Ctl(pantalla, "btnGrabar").PerformClick()
             End Using
-            Assert.Equal("S", Sql("SELECT flag_venta FROM documento WHERE codigo_documento = @c AND documento = 'DOC G'", "@c", siguiente))
+            Assert.Equal("S", Ejecutar("SELECT flag_venta FROM documento WHERE codigo_documento = @c AND documento = 'DOC G'", "@c", siguiente))
         Finally
-            Sql("DELETE FROM documento WHERE documento = 'DOC G'")
+            Ejecutar("DELETE FROM documento WHERE documento = 'DOC G'")
         End Try
     End Sub
 
@@ -130,13 +115,13 @@ Public Class PantallasGTests
                 Assert.Equal(50, CInt(Ctl(pantalla, "txtHasta").EditValue))
             End Using
         Finally
-            Sql("DELETE FROM sri_autorizacion WHERE autorizacion = 'G-999'")
+            Ejecutar("DELETE FROM sri_autorizacion WHERE autorizacion = 'G-999'")
         End Try
     End Sub
 
     <Fact>
     Public Sub Man_Erp_Acceso_EditGrabaLosAccesosMarcados()
-        Dim antes = CInt(Sql("SELECT COALESCE(MAX(idacceso), 0) FROM erp_acceso"))
+        Dim antes = CInt(Ejecutar("SELECT COALESCE(MAX(idacceso), 0) FROM erp_acceso"))
         Try
             Using pantalla As New Man_Erp_Acceso_Edit With {.Id_Registro = 0}
                 pantalla.Show()
@@ -146,10 +131,10 @@ Public Class PantallasGTests
                 tb.Rows(1)("ok") = True
                 Ctl(pantalla, "btnGrabar").PerformClick()
             End Using
-            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM erp_acceso_detalle d JOIN erp_acceso a ON a.idacceso = d.idacceso WHERE a.idacceso > @a AND a.idgrupo = 2", "@a", antes)))
+            Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM erp_acceso_detalle d JOIN erp_acceso a ON a.idacceso = d.idacceso WHERE a.idacceso > @a AND a.idgrupo = 2", "@a", antes)))
         Finally
-            Sql("DELETE FROM erp_acceso_detalle WHERE idacceso > @a", "@a", antes)
-            Sql("DELETE FROM erp_acceso WHERE idacceso > @a", "@a", antes)
+            Ejecutar("DELETE FROM erp_acceso_detalle WHERE idacceso > @a", "@a", antes)
+            Ejecutar("DELETE FROM erp_acceso WHERE idacceso > @a", "@a", antes)
         End Try
     End Sub
 
@@ -165,10 +150,10 @@ Public Class PantallasGTests
                 Ctl(pantalla, "btnAgregar").PerformClick()
                 Ctl(pantalla, "btnGuardar").PerformClick()
             End Using
-            Assert.Equal(DatePart(DateInterval.WeekOfYear, fecha, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1), CInt(Sql("SELECT semana FROM reposicion_lista_blanca WHERE glosa = 'FERIADO G'")))
-            Assert.True(CInt(Sql("SELECT COUNT(*) FROM reposicion_rol_pedido WHERE periodo = @p", "@p", Now.Year)) >= 52)
+            Assert.Equal(DatePart(DateInterval.WeekOfYear, fecha, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1), CInt(Ejecutar("SELECT semana FROM reposicion_lista_blanca WHERE glosa = 'FERIADO G'")))
+            Assert.True(CInt(Ejecutar("SELECT COUNT(*) FROM reposicion_rol_pedido WHERE periodo = @p", "@p", Now.Year)) >= 52)
         Finally
-            Sql("DELETE FROM reposicion_lista_blanca WHERE glosa = 'FERIADO G'")
+            Ejecutar("DELETE FROM reposicion_lista_blanca WHERE glosa = 'FERIADO G'")
         End Try
     End Sub
 
@@ -182,9 +167,9 @@ Public Class PantallasGTests
                 Ctl(pantalla, "btnGrabar").PerformClick()
                 Assert.Equal("AVG-001", pantalla.codigo_padre)
             End Using
-            Assert.Equal("BOTON G", Sql("SELECT producto FROM producto WHERE codigo_producto = 'AVG-001'"))
+            Assert.Equal("BOTON G", Ejecutar("SELECT producto FROM producto WHERE codigo_producto = 'AVG-001'"))
         Finally
-            Sql("DELETE FROM producto WHERE codigo_producto = 'AVG-001'")
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = 'AVG-001'")
         End Try
     End Sub
 
@@ -200,8 +185,8 @@ Public Class PantallasGTests
 
     <Fact>
     Public Sub SolicitudesRecepcionMuestraLasLineasDeLaSolicitudYCancelaUnItem()
-        Dim id = CInt(Sql("INSERT INTO compras_solicitud_cabecera (numero_solicitud, fecha_solicitud, codigo_estado, flag_aprobado) VALUES (9, @f, '25', 'S') RETURNING idsolicitud", "@f", Today))
-        Sql("INSERT INTO compras_solicitud_detalle (idsolicitud, codigo_producto, cantidad_solicitada) VALUES (@i, 'SRG-1', 2), (@i, 'SRG-2', 3)", "@i", id)
+        Dim id = CInt(Ejecutar("INSERT INTO compras_solicitud_cabecera (numero_solicitud, fecha_solicitud, codigo_estado, flag_aprobado) VALUES (9, @f, '25', 'S') RETURNING idsolicitud", "@f", Today))
+        Ejecutar("INSERT INTO compras_solicitud_detalle (idsolicitud, codigo_producto, cantidad_solicitada) VALUES (@i, 'SRG-1', 2), (@i, 'SRG-2', 3)", "@i", id)
         Try
             Using pantalla As New SolicitudesRecepcion
                 pantalla.Show()
@@ -215,10 +200,10 @@ Public Class PantallasGTests
                 Assert.Equal(2, DirectCast(Ctl(pantalla, "gcDetalle").DataSource, DataTable).Rows.Count)
                 Ctl(pantalla, "btnCancelaItem").PerformClick()
             End Using
-            Assert.Equal("40", Sql("SELECT codigo_estado FROM compras_solicitud_detalle WHERE idsolicitud = @i AND codigo_producto = 'SRG-1'", "@i", id))
+            Assert.Equal("40", Ejecutar("SELECT codigo_estado FROM compras_solicitud_detalle WHERE idsolicitud = @i AND codigo_producto = 'SRG-1'", "@i", id))
         Finally
-            Sql("DELETE FROM compras_solicitud_detalle WHERE idsolicitud = @i", "@i", id)
-            Sql("DELETE FROM compras_solicitud_cabecera WHERE idsolicitud = @i", "@i", id)
+            Ejecutar("DELETE FROM compras_solicitud_detalle WHERE idsolicitud = @i", "@i", id)
+            Ejecutar("DELETE FROM compras_solicitud_cabecera WHERE idsolicitud = @i", "@i", id)
         End Try
     End Sub
 

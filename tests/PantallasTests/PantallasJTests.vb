@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
 
@@ -9,10 +8,6 @@ Public Class PantallasJTests
     Public Sub New()
         Entorno.Iniciar()
     End Sub
-
-    Private Shared Function Ctl(pantalla As Form, nombre As String) As Object
-        Return pantalla.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(pantalla)
-    End Function
 
     <Fact>
     Public Sub VentaRapidaRetailAbrePagandoConPuntos()

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
@@ -9,16 +8,6 @@ Public Class PantallasMTests
     Public Sub New()
         Entorno.Iniciar()
     End Sub
-
-    Private Shared Function Ejecutar(sql As String, ParamArray valores() As Object) As Object
-        Using cn As New SqlConnection(General.Conexion()), cmd As New SqlCommand(sql, cn)
-            For i = 0 To valores.Length - 1 Step 2
-                cmd.Parameters.AddWithValue(CStr(valores(i)), valores(i + 1))
-            Next
-            cn.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     <Fact>
     Public Sub EstadoCuentaMuestraLaVentaConSuPagoEnEfectivo()
