@@ -3,3 +3,9 @@
 CREATE VIEW mb_demo.productos AS
   SELECT p.*, p.codigo_categoria AS idcategoria, p.codigo_linea AS idlinea, p.codigo_sublinea AS idsublinea
   FROM mb_demo.producto p;
+
+-- The product finder's query (the kinds of search of db/15_busquedas_mas.sql that list products): stock, last cost
+-- and season of each active product.
+CREATE OR REPLACE VIEW mb_demo.busqueda_producto AS
+    SELECT a.codigo_producto, a.producto, a.producto2, a.abreviado, a.codigo_unimed, a.codigo_unimed AS und, u.codigo_tributario AS codigo_unimed_sunat, a.codigo_padre, a.codigo_marca, a.codigo_amarre, a.codigo_barras, a.codigo_barras AS codigogs1, a.idcategoria, a.idlinea, a.idsublinea, a.precio, a.flag_inafecto, a.flag_icbper, a.flag_no_kardex, a.flag_donacion, a.flag_padre, a.idpersona, COALESCE((SELECT SUM(s.saldo) FROM mb_demo.almacen_saldo s WHERE s.codigo_producto = a.codigo_producto), 0) AS stock, (SELECT d.costo_movimiento FROM mb_demo.detalle_kardex d WHERE d.codigo_producto = a.codigo_producto ORDER BY d.idkardex DESC, d.secuencia DESC LIMIT 1) AS costo_unitario, (SELECT d.costo_movimientod FROM mb_demo.detalle_kardex d WHERE d.codigo_producto = a.codigo_producto ORDER BY d.idkardex DESC, d.secuencia DESC LIMIT 1) AS costo_unitario_md, (SELECT MIN(pc.iditem) FROM mb_demo.producto_caracteristica pc JOIN mb_demo.caracteristica c ON c.idcaracteristica = pc.idcaracteristica AND c.identificador = 'TEMPORADAS' WHERE pc.codigo_producto = a.codigo_producto) AS temporadaiditem 
+    FROM mb_demo.productos a LEFT JOIN mb_demo.unidad_medida u ON u.codigo_unimed = a.codigo_unimed WHERE a.codigo_estado = '01';
