@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ComprasPorFamilia
     Inherits DevExpress.XtraEditors.XtraForm
 

@@ -5,10 +5,6 @@ Partial Public Class ComprasPorFamilia
 
     Dim msg_error_datos As String
 
-    Public Sub New()
-        InitializeComponent()
-    End Sub
-
     Public Sub actualizar()
         If hiloDatos.IsBusy Then Exit Sub
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
