@@ -544,7 +544,7 @@ namespace DevExpress.XtraEditors
         public override void ShowPopup()
         {
             var content = PopupContent;
-            if (content == null || IsPopupOpen || !RaiseQueryPopUp()) return;
+            if (content == null || IsPopupOpen || !RaiseQueryPopUp() || IsPopupOpen) return; // a QueryPopUp handler may have shown it already
             content.Visible = true;
             drop = new ToolStripDropDown { AutoClose = Properties.CloseOnOuterMouseClick, Padding = Padding.Empty };
             var host = new ToolStripControlHost(content) { AutoSize = false, Size = content.Size, Margin = Padding.Empty, Padding = Padding.Empty };
@@ -557,7 +557,7 @@ namespace DevExpress.XtraEditors
         void AfterClose()
         {
             var content = PopupContent;
-            if (drop != null) { drop.Items.Clear(); drop.Dispose(); drop = null; }
+            if (drop != null) { var d = drop; drop = null; d.Items.Clear(); BeginInvoke((Action)d.Dispose); } // not inside its own Closed event
             if (content != null) content.Visible = false;
             OnPopupClosed();
             RaiseClosed();
@@ -565,7 +565,16 @@ namespace DevExpress.XtraEditors
 
         protected virtual void OnPopupClosed() { }
 
-        public override void ClosePopup() { if (drop != null) drop.Close(ToolStripDropDownCloseReason.CloseCalled); }
+        /// <summary>Mono's ToolStripDropDown.Close keeps the keyboard on the closed drop-down; its Dismiss, as a click outside, hands it back.</summary>
+        static readonly System.Reflection.MethodInfo dismiss = typeof(ToolStrip).GetMethod("Dismiss",
+            System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic, null, new[] { typeof(ToolStripDropDownCloseReason) }, null);
+
+        public override void ClosePopup()
+        {
+            if (drop == null) return;
+            if (dismiss != null) dismiss.Invoke(drop, new object[] { ToolStripDropDownCloseReason.CloseCalled });
+            else drop.Close(ToolStripDropDownCloseReason.CloseCalled);
+        }
 
     }
 
