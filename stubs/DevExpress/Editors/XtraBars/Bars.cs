@@ -503,14 +503,20 @@ namespace DevExpress.XtraBars
     {
         readonly BarManager manager;
         internal BarDockControls(BarManager manager) { this.manager = manager; }
-        protected override void InsertItem(int index, BarDockControl item) { base.InsertItem(index, item); item.Manager = manager; }
+        protected override void InsertItem(int index, BarDockControl item)
+        {
+            base.InsertItem(index, item);
+            item.Manager = manager;
+            // Designers add the top, bottom, left and right dock controls in that order, some without setting Dock.
+            if (item.Dock == DockStyle.None && index < 4) item.Dock = new[] { DockStyle.Top, DockStyle.Bottom, DockStyle.Left, DockStyle.Right }[index];
+        }
     }
 
     /// <summary>The strip along one side of the form holding the bars docked there.</summary>
     public class BarDockControl : Panel
     {
         BarManager manager;
-        public BarDockControl() { Height = 0; }
+        public BarDockControl() { Size = Size.Empty; }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public BarManager Manager { get => manager; set { manager = value; if (value != null && !value.DockControls.Contains(this)) value.DockControls.Add(this); } }
 
