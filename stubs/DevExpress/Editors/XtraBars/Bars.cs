@@ -643,8 +643,28 @@ namespace DevExpress.XtraBars
                 total += side == BarDockStyle.Left || side == BarDockStyle.Right ? ts.PreferredSize.Width : ts.PreferredSize.Height;
             }
             if (side == BarDockStyle.Left || side == BarDockStyle.Right) dock.Width = Math.Max(dock.Width, total);
-            else dock.Height = Math.Max(dock.Height, total);
+            else
+            {
+                dock.Height = Math.Max(dock.Height, total);
+                dock.Resize += (s, e) => Wrap(dock);
+                Wrap(dock);
+            }
             dock.ResumeLayout();
+        }
+
+        /// <summary>A bar whose items don't fit the form's width shows them on more rows instead of in its overflow.</summary>
+        static void Wrap(BarDockControl dock)
+        {
+            if (dock.Width <= 0) return;
+            int height = 0;
+            foreach (var ts in dock.Controls.OfType<ToolStrip>())
+            {
+                int need = ts.Padding.Horizontal + ts.Items.Cast<ToolStripItem>().Where(i => i.Available).Sum(i => i.GetPreferredSize(Size.Empty).Width + i.Margin.Horizontal);
+                var style = need > dock.Width ? ToolStripLayoutStyle.Flow : ToolStripLayoutStyle.HorizontalStackWithOverflow;
+                if (ts.LayoutStyle != style) ts.LayoutStyle = style;
+                if (ts.Visible) height += style == ToolStripLayoutStyle.Flow ? ts.GetPreferredSize(new Size(dock.Width, 0)).Height : ts.PreferredSize.Height;
+            }
+            if (height > 0 && dock.Height != height) dock.Height = height;
         }
 
         public void BeginInit() { }
