@@ -203,20 +203,20 @@ INSERT INTO mb_demo.tipo_plantilla (idtipo, tipo_plantilla) VALUES (1, 'DOCUMENT
 INSERT INTO mb_demo.gestor_correos (idgestor, gestor, email) VALUES (1, 'SISTEMA', 'sistema@localhost');
 
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
-    (2, 'idpersona', 'persona', 'Trabajadores', 'SELECT a.idpersona, a.persona, a.numero_identidad FROM persona a WHERE a.idpersona IN (SELECT t.idpersona FROM persona_tipo t WHERE t.tipo = 3)'),
-    (3, 'idpersona', 'persona', 'Clientes', 'SELECT a.idpersona, a.persona, a.numero_identidad, a.direccion FROM persona a WHERE a.idpersona IN (SELECT t.idpersona FROM persona_tipo t WHERE t.tipo = 1) AND a.codigo_estado = ''01'''),
+    (2, 'idpersona', 'persona', 'Trabajadores', 'SELECT * FROM busqueda_persona a'),
+    (3, 'idpersona', 'persona', 'Clientes', 'SELECT * FROM busqueda_persona a WHERE a.tipo_persona = 1'),
     (8, 'area_trabajo', 'descripcion', 'Areas de trabajo', 'SELECT a.area_trabajo, a.descripcion FROM m_area_trabajo a WHERE a.codigo_estado = ''01'''),
-    (12, 'idproyecto', 'proyecto', 'Proyectos', 'SELECT a.idproyecto, a.proyecto, a.centro_costo FROM proyecto a WHERE a.codigo_estado = ''01'''),
-    (14, 'codigo_documento', 'documento', 'Documentos', 'SELECT a.codigo_documento, a.documento, a.abreviado FROM documento a WHERE a.codigo_estado = ''01'''),
-    (23, 'idpersona', 'persona', 'Personas', 'SELECT a.idpersona, a.persona, a.numero_identidad FROM persona a WHERE a.codigo_estado = ''01'''),
-    (27, 'idalmacen', 'almacen', 'Almacenes', 'SELECT a.idalmacen, a.almacen, a.codigo_almacen, a.abreviado, a.idsucursal, a.flag_ajuste, a.flag_transito FROM almacen a WHERE a.codigo_estado = ''01'''),
+    (12, 'idproyecto', 'proyecto', 'Proyectos', 'SELECT a.idproyecto, a.proyecto, a.proyecto AS descripcion, a.centro_costo, a.responsable_proyecto, a.fecha_inicio, a.aprueba_programacion_pagos, a.entrega_programacion_pagos, a.recibe_programacion_pagos FROM proyecto a WHERE a.codigo_estado = ''01'''),
+    (14, 'codigo_documento', 'documento', 'Documentos', 'SELECT a.* FROM documento a WHERE a.codigo_estado = ''01'''),
+    (23, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
+    (27, 'idalmacen', 'almacen', 'Almacenes', 'SELECT a.idalmacen, a.almacen, a.codigo_almacen, a.abreviado, a.idsucursal, a.direccion AS "Dirección", a.flag_ajuste, a.flag_transito, a.flag_cd, a.flag_suministro, a.flag_tela FROM almacen a WHERE a.codigo_estado = ''01'''),
     (36, 'codigo_moneda', 'moneda', 'Monedas', 'SELECT a.codigo_moneda, a.moneda, a.abreviado FROM moneda a WHERE a.codigo_estado = ''01'''),
     (38, 'codigo_usuario', 'nombre', 'Usuarios', 'SELECT a.codigo_usuario, a.nombre, a.cargo FROM usuario a WHERE a.codigo_estado = ''01'''),
     (40, 'idsucursal', 'sucursal', 'Sucursales', 'SELECT a.idsucursal, a.sucursal, a.idempresa FROM m_sucursales a WHERE a.codigo_estado = ''01'''),
     (53, 'idprecio', 'descripcion', 'Tipos de precio', 'SELECT a.idprecio, a.descripcion, a.identificador FROM tipo_precio a WHERE a.codigo_estado = ''01'''),
     (55, 'idlista', 'lista', 'Listas de precios', 'SELECT a.idlista, a.lista, a.abreviado, a.codigo_moneda, a.flag_maestro, a.flag_puntoventa FROM lista_precio a WHERE a.codigo_estado = ''01'''),
     (5086, 'idpersona', 'persona', 'Personas', 'SELECT a.idpersona, a.persona, a.numero_identidad, t.tipo AS tipo_persona FROM persona a JOIN persona_tipo t ON t.idpersona = a.idpersona WHERE a.codigo_estado = ''01'''),
-    (5324, 'idimpresora', 'marca', 'Impresoras', 'SELECT a.idimpresora, a.marca, a.codigo, a.ruta, a.uso FROM impresoras a WHERE a.codigo_estado = ''01''');
+    (5324, 'idimpresora', 'marca', 'Impresoras', 'SELECT a.idimpresora, a.marca, a.codigo, a.ruta, a.uso, a.cantidad_columnas FROM impresoras a WHERE a.codigo_estado = ''01''');
 
 INSERT INTO mb_demo.encuesta_pregunta (idencuesta, idpregunta, pregunta, idtipopregunta, orden, idempresa, idsucursal) VALUES
     (1, 1, '¿Cómo califica la atención recibida?', 1, 1, 1, 0), (1, 2, '¿Recomendaría la tienda?', 2, 2, 1, 0);

@@ -12,17 +12,16 @@ INSERT INTO mb_demo.ubigeo (codigo_ubigeo, codigo_ubigeo_real, ubigeo, codigo_pa
 ON CONFLICT DO NOTHING;
 
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
-    (4, 'idpersona', 'persona', 'Vendedores', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.tipo_identidad, p.direccion, p.telefono, p.email1, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 3 WHERE p.codigo_estado = ''01'''),
+    (4, 'idpersona', 'persona', 'Vendedores', 'SELECT p.idpersona, p.persona, p.persona AS vendedor, p.numero_identidad, p.tipo_identidad, p.direccion, p.telefono, p.email1, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 3 WHERE p.codigo_estado = ''01'''),
     (5047, 'idpersona', 'persona', 'Vendedores', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.tipo_identidad, p.numero_identidad AS documento_identidad, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 3 WHERE p.codigo_estado = ''01'''),
-    (5036, 'idpersona', 'persona', 'Clientes', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.tipo_identidad, p.direccion, COALESCE(t.direccion_entrega, p.direccion_entrega) AS direccion_entrega_cliente, p.telefono, p.email1, p.ciudad, p.contacto, p.cumpleanio, p.flag_extranjero, p.flag_multiple, p.codigo_forpag, p.idcalificacion, t.tipo AS tipo_persona, (SELECT MIN(v.idvendedor) FROM persona_vendedor v WHERE v.idpersona = p.idpersona) AS idvendedor FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 1 WHERE p.codigo_estado = ''01'''),
+    (5036, 'idpersona', 'persona', 'Clientes', 'SELECT * FROM busqueda_persona a'),
     (5037, 'idpersona', 'persona', 'Proveedores', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.tipo_identidad, p.direccion, p.telefono, p.email1, p.codigo_forpag, p.flag_pnatural, p.idcalificacion, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 2 WHERE p.codigo_estado = ''01'''),
-    (5057, 'idpersona', 'persona', 'Personas', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.tipo_identidad, p.direccion, COALESCE(t.direccion_entrega, p.direccion_entrega) AS direccion_entrega_cliente, COALESCE(t.direccion_entrega, p.direccion_entrega) AS direccion_entrega_proveedor, p.flag_multiple, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona WHERE p.codigo_estado = ''01'''),
+    (5057, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
     (5050, 'idpersona', 'persona', 'Auxiliares', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.flag_multiple, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona WHERE p.codigo_estado = ''01'''),
     (5065, 'idpersona', 'persona', 'Personas', 'SELECT p.idpersona, p.persona, p.numero_identidad, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona WHERE p.codigo_estado = ''01'''),
-    (30, 'codigo_producto', 'producto', 'Productos', 'SELECT a.codigo_producto, a.producto, a.producto2, a.codigo_unimed, a.codigo_unimed AS und, a.codigo_padre, a.codigo_marca, a.codigo_amarre, a.idcategoria, a.idlinea, a.precio, a.flag_inafecto, a.flag_icbper, a.flag_no_kardex, a.flag_donacion, a.flag_padre FROM productos a WHERE a.codigo_estado = ''01'''),
-    (5066, 'codigo_producto', 'producto', 'Productos', 'SELECT a.codigo_producto, a.producto, a.codigo_unimed, a.codigo_padre, a.codigo_marca, a.precio, a.flag_inafecto, a.flag_icbper, a.flag_padre FROM productos a WHERE a.codigo_estado = ''01'''),
-    (5083, 'codigo_producto', 'producto', 'Productos', 'SELECT a.codigo_producto, a.producto, a.codigo_unimed, a.codigo_padre, a.codigo_marca, a.codigo_amarre, a.idcategoria, a.idlinea, a.precio, a.flag_inafecto, a.flag_icbper, a.flag_no_kardex, a.flag_donacion FROM productos a WHERE a.codigo_estado = ''01'''),
-    (5048, 'centro_costo', 'descripcion', 'Centros de costo', 'SELECT a.idcc AS centro_costo, a.descripcion, a.anio FROM centro_costo a WHERE a.codigo_estado = ''01'''),
+    (30, 'codigo_producto', 'producto', 'Productos', 'SELECT * FROM busqueda_producto_venta a'),
+    (5066, 'codigo_producto', 'producto', 'Productos', 'SELECT a.codigo_producto, a.producto, a.codigo_unimed, a.codigo_unimed AS "U.M.", a.codigo_padre, a.codigo_marca, a.precio, a.flag_inafecto, a.flag_icbper, a.flag_padre FROM productos a WHERE a.codigo_estado = ''01'''),
+    (5048, 'centro_costo', 'descripcion', 'Centros de costo', 'SELECT a.idcc AS centro_costo, a.descripcion, a.anio, ''N'' AS flag_partida_obra FROM centro_costo a WHERE a.codigo_estado = ''01'''),
     (6, 'centro_costo', 'descripcion', 'Centros de costo', 'SELECT a.idcc AS centro_costo, a.descripcion, a.anio FROM centro_costo a WHERE a.codigo_estado = ''01'''),
     (5051, 'idsucursal', 'sucursal', 'Sucursales', 'SELECT a.idsucursal, a.sucursal, a.abreviado, a.idempresa FROM m_sucursales a WHERE a.codigo_estado = ''01'''),
     (5049, 'codigo_usuario', 'nombre', 'Usuarios', 'SELECT a.codigo_usuario, a.nombre, a.cargo, a.email FROM usuario a WHERE a.codigo_estado = ''01'''),
@@ -34,12 +33,12 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (5040, 'iditem', 'item', 'Items', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'''),
     (5042, 'iditem', 'item', 'Items', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'''),
     (5045, 'iditem', 'item', 'Items', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'''),
-    (5044, 'cuenta', 'descripcion', 'Cuentas contables', 'SELECT a.cuenta, a.descripcion, a.anio, a.idplancontable, a.flag_ultimonivel, a.flag_automatico, a.anexo_obligatorio, a.idtipoanexo, a.cc_obligatorio, a.fecven_obligatorio, a.flag_requiere_responsable FROM plan_contable a WHERE a.codigo_estado = ''01'''),
+    (5044, 'cuenta', 'descripcion', 'Cuentas contables', 'SELECT a.cuenta, a.descripcion, a.anio, a.idplancontable, a.flag_ultimonivel, a.flag_automatico, a.anexo_obligatorio, a.idtipoanexo, a.cc_obligatorio, a.fecven_obligatorio, a.flag_requiere_responsable, ''N'' AS flag_detraccion FROM plan_contable a WHERE a.codigo_estado = ''01'''),
     (16, 'cuenta', 'descripcion', 'Plan contable', 'SELECT a.cuenta, a.descripcion, a.anio, a.idplancontable, a.flag_ultimonivel, a.flag_automatico FROM plan_contable a WHERE a.codigo_estado = ''01'''),
     (5052, 'cuenta', 'descripcion', 'Plan contable', 'SELECT a.cuenta, a.descripcion, a.anio, a.idplancontable, a.flag_ultimonivel FROM plan_contable a WHERE a.codigo_estado = ''01'''),
     (5038, 'cuenta', 'descripcion', 'Cuentas', 'SELECT a.cuenta, a.descripcion, a.anio, a.idplancontable, a.flag_ultimonivel, a.flag_automatico, a.anexo_obligatorio, a.idtipoanexo, a.cc_obligatorio, a.fecven_obligatorio FROM plan_contable a WHERE a.codigo_estado = ''01'''),
-    (5039, 'partida', 'descripcion', 'Partidas', 'SELECT a.partida, a.descripcion, a.tipo FROM partida a WHERE a.codigo_estado = ''01'''),
-    (13, 'partida', 'descripcion', 'Partidas', 'SELECT a.partida, a.descripcion, a.tipo FROM partida a WHERE a.codigo_estado = ''01'''),
+    (5039, 'partida', 'descripcion', 'Partidas', 'SELECT a.* FROM m_partidas a WHERE a.codigo_estado = ''01'''),
+    (13, 'partida', 'descripcion', 'Partidas', 'SELECT a.* FROM m_partidas a WHERE a.codigo_estado = ''01'''),
     (15, 'codigo_concepto', 'descripcion', 'Conceptos', 'SELECT a.codigo_concepto, a.descripcion FROM concepto_contable a WHERE a.codigo_estado = ''01'''),
     (5054, 'codigo_concepto', 'descripcion', 'Conceptos', 'SELECT a.codigo_concepto, a.descripcion FROM concepto_contable a WHERE a.codigo_estado = ''01'''),
     (43, 'iddistribucion', 'observacion', 'Ordenes de distribución', 'SELECT a.iddistribucion, COALESCE(a.observacion, CAST(a.iddistribucion AS varchar(20))) AS observacion, a.observacion AS observaciones, a.fecha_emision, a.idvendedor, a.idzona AS zona, a.flag_logistica, a.flag_tesoreria, a.idvoucher_liquidacion AS idvoucher, a.idauditoria, a.codigo_estado FROM orden_distribucion a'),
@@ -50,4 +49,29 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (5041, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT a.codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01'''),
     (5043, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT a.codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01'''),
     (5058, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT a.codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01''')
+ON CONFLICT DO NOTHING;
+
+-- Catalogs that kinds list and no other file holds: a customer's cluster, business type, customer type, guarantee and
+-- route (ClientesDatosComplementarios: kinds 44, 46, 47, 48, 51, with the columns UC_Buscador_Nuevo shows for them)
+-- and the accounting annexes of an annex type (plan_contable.idtipoanexo; Anexo 5079, Provision_Destino 5173).
+CREATE TABLE IF NOT EXISTS mb_demo.cluster_cliente (idcluster int PRIMARY KEY, cluster varchar(100), abreviado varchar(20), codigo_estado varchar(2) DEFAULT '01');
+CREATE TABLE IF NOT EXISTS mb_demo.tipo_negocio (idtipo_negocio int PRIMARY KEY, tipo_negocio varchar(100), abreviado varchar(20), codigo_estado varchar(2) DEFAULT '01');
+CREATE TABLE IF NOT EXISTS mb_demo.tipo_cliente (idtipo_cliente int PRIMARY KEY, tipo_cliente varchar(100), abreviado varchar(20), codigo_estado varchar(2) DEFAULT '01');
+CREATE TABLE IF NOT EXISTS mb_demo.garantia (idgarantia int PRIMARY KEY, garantia varchar(100), abreviado varchar(20), codigo_estado varchar(2) DEFAULT '01');
+CREATE TABLE IF NOT EXISTS mb_demo.ruta (idruta int PRIMARY KEY, ruta varchar(100), codigo_estado varchar(2) DEFAULT '01');
+CREATE TABLE IF NOT EXISTS mb_demo.anexo (idanexo int PRIMARY KEY, anexo varchar(150), idtipoanexo int, codigo_estado varchar(2) DEFAULT '01');
+INSERT INTO mb_demo.cluster_cliente (idcluster, cluster, abreviado) VALUES (1, 'ALTO', 'A'), (2, 'MEDIO', 'M'), (3, 'BAJO', 'B') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.tipo_negocio (idtipo_negocio, tipo_negocio, abreviado) VALUES (1, 'BODEGA', 'BOD'), (2, 'TIENDA DE ROPA', 'TDA') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.tipo_cliente (idtipo_cliente, tipo_cliente, abreviado) VALUES (1, 'MAYORISTA', 'MAY'), (2, 'MINORISTA', 'MIN') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.garantia (idgarantia, garantia, abreviado) VALUES (1, 'LETRA AVALADA', 'LET'), (2, 'CARTA FIANZA', 'CF') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.ruta (idruta, ruta) VALUES (1, 'RUTA LIMA CENTRO'), (2, 'RUTA LIMA SUR') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.anexo (idanexo, anexo, idtipoanexo) VALUES (1, 'ANEXO GENERAL', 1), (2, 'OBRA PRINCIPAL', 2) ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
+    (44, 'idcluster', 'cluster', 'Clusters', 'SELECT a.idcluster, a.cluster, a.abreviado FROM cluster_cliente a WHERE a.codigo_estado = ''01'''),
+    (46, 'idtipo_negocio', 'tipo_negocio', 'Tipos de negocio', 'SELECT a.idtipo_negocio, a.tipo_negocio, a.abreviado FROM tipo_negocio a WHERE a.codigo_estado = ''01'''),
+    (47, 'idtipo_cliente', 'tipo_cliente', 'Tipos de cliente', 'SELECT a.idtipo_cliente, a.tipo_cliente, a.abreviado FROM tipo_cliente a WHERE a.codigo_estado = ''01'''),
+    (48, 'idgarantia', 'garantia', 'Garantías', 'SELECT a.idgarantia, a.garantia, a.abreviado FROM garantia a WHERE a.codigo_estado = ''01'''),
+    (51, 'idruta', 'ruta', 'Rutas', 'SELECT a.idruta, a.ruta FROM ruta a WHERE a.codigo_estado = ''01'''),
+    (5079, 'idanexo', 'anexo', 'Anexos', 'SELECT a.idanexo, a.anexo, a.idtipoanexo FROM anexo a WHERE a.codigo_estado = ''01'''),
+    (5173, 'idanexo', 'anexo', 'Anexos', 'SELECT a.idanexo, a.anexo, a.idtipoanexo FROM anexo a WHERE a.codigo_estado = ''01''')
 ON CONFLICT DO NOTHING;

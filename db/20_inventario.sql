@@ -10,6 +10,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.almacen (
     flag_noreportes varchar(1) DEFAULT 'N', flag_ajuste varchar(1) DEFAULT 'N', flag_nostock varchar(1) DEFAULT 'N', flag_surtido varchar(1) DEFAULT 'N',
     flag_transito varchar(1) DEFAULT 'N', flag_no_kardex_contable varchar(1) DEFAULT 'N', flag_almacen_consignacion varchar(1) DEFAULT 'N',
     flag_consignaciones varchar(1) DEFAULT 'N', flag_colas varchar(1) DEFAULT 'N', flag_externo varchar(1) DEFAULT 'N', flag_corporativo varchar(1) DEFAULT 'N',
+    flag_cd varchar(1) DEFAULT 'N', flag_suministro varchar(1) DEFAULT 'N', flag_tela varchar(1) DEFAULT 'N',
     fecha_bloqueo timestamp, codigo_estado varchar(2) DEFAULT '01', idauditoria int DEFAULT 0);
 CREATE TABLE IF NOT EXISTS mb_demo.almacen_proyecto (idalmacen int, idproyecto int);
 CREATE TABLE IF NOT EXISTS mb_demo.almacen_frente (idalmacen int, iditem int, idcaracteristica_frente int);

@@ -328,10 +328,10 @@ Public Module Definiciones
 
     ''' <summary>
     ''' Tipo de persona que se graba con Persona_BL. Los documentos usan 1 cliente, 2 proveedor y 3
-    ''' trabajador; el tercero toma el 4.
+    ''' trabajador; el tercero es el 5 de la tabla tipo_persona, el que lista Man_Tercero.
     ''' </summary>
     Public Enum TipoPersona As Integer
-        Tercero = 4
+        Tercero = 5
     End Enum
 
     ''' <summary>

@@ -328,7 +328,7 @@ Partial Public Module General
         Generico = 5080
         Selecciona_Usuario = 5081
         TipoDocumento = 5082
-        Buscar_Producto = 5083
+        Buscar_Producto = 5315 ' la misma busqueda que PRODUCTO_TODOS
         Productos_BuscadorGeneral = 5084
         Lista_Todas_Personas = 5085
         ninguno = 5086
@@ -387,8 +387,8 @@ Partial Public Module General
         Familias = 5140
         MOVIMIENTO = 5141
         Contacto = 5142
-        Buscar_Cliente = 5144
-        Buscar_Personal = 5145
+        Buscar_Cliente = 5316 ' la misma busqueda que PERSONA_CLIENTE
+        Buscar_Personal = 5108 ' la misma busqueda que PERSONAL
         ProductosTopes = 5146
         AlmacenesTopes = 5147
         Tran_Documento_Recepcion_Compra = 5148
@@ -401,9 +401,9 @@ Partial Public Module General
         BuscaListas_Precios = 5155
         Almacenero = 5156
         productos_full = 5157
-        cProducto = 5158
-        cCliente = 5159
-        cPersonal = 5160
+        cProducto = 5090 ' la misma busqueda que PRODUCTOS_VENTAS
+        cCliente = 5181 ' la misma busqueda que LISTADO_PERSONAS
+        cPersonal = 5182 ' la misma busqueda que RRHH_Mantenimientos
         Talla = 5161
         PRODUCTOS_PADRE = 5162
         DocumentoRef = 5163
@@ -422,7 +422,7 @@ Partial Public Module General
         Proveedor_Fiscal = 5177
         Lugar_Entrega = 5178
         TipoRegla = 5179
-        EMPLEADO = 5180
+        EMPLEADO = 5087 ' la misma busqueda que cVendedorVta
         LISTADO_PERSONAS = 5181
         RRHH_Mantenimientos = 5182
         Documento_Venta = 5183
@@ -438,7 +438,7 @@ Partial Public Module General
         Sede_Central = 5193
         Responsable_Liquidacion = 5194
         Customizado = 5195
-        ClientesSedes = 5196
+        ClientesSedes = 44 ' la misma busqueda que cluster
         EBusqueda_marca_vehiculos = 5197
         EBusqueda_tipo_vehiculos = 5198
         CLIENTE_NAT_JUR = 5199
@@ -537,7 +537,7 @@ Partial Public Module General
         BANCO_BOA = 5295
         COBERTURA_AGENCIAS = 5296
         USUARIO_KEOP = 5297
-        BuscarVendedor = 5298
+        BuscarVendedor = 5107 ' la misma busqueda que PERSONA_CONCESIONARIO
         Logistica_Liquidacion = 5299
         Temporadas = 5300
         Clientes__HDR = 5301
@@ -584,8 +584,8 @@ Partial Public Module General
         Agencia_Transporte_S = 5344
         DOCUMENTO_PRODUCTO_PROVEEDOR = 5345
         TBLISTAPRECIOS = 5346
-        TiposClientes = 5347
-        TiposNegocio = 5348
+        TiposClientes = 47 ' la misma busqueda que tipo_cliente
+        TiposNegocio = 46 ' la misma busqueda que tipo_negocio
         Canales = 5349
         Tipo_Documento_Percepcion = 5350
         ListaCentroCosto = 5351

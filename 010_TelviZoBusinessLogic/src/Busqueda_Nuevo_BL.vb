@@ -1,5 +1,7 @@
+Imports System.Text.RegularExpressions
+
 ''' <summary>The generic finder (UC_Buscador_Nuevo): each kind of search (General.eBusqueda_Nuevo) is a row of table
-''' busqueda_nuevo with its query (a SELECT; Filtro is given SQL over its columns as alias a), value and display columns.</summary>
+''' busqueda_nuevo with its query (a SELECT; Filtro is given SQL over its columns as alias a, or b, p ...), value and display columns.</summary>
 Public Class Busqueda_Nuevo_BL
 
     Public Shared Function Obtener(ByVal TipoBusqueda As Integer) As Busqueda_Nuevo_BE
@@ -12,6 +14,9 @@ Public Class Busqueda_Nuevo_BL
     Public Shared Function Listar(ByVal Cadena As String, ByVal Filtro As String, ByVal TipoBusqueda As Integer, ByVal Flag_Sede_Central As Boolean, ByVal Flag_Masivo As Boolean) As DataTable
         Dim r = Datos.Tabla("SELECT consulta, valuemember, displaymember FROM busqueda_nuevo WHERE idbusqueda = @id", "@id", TipoBusqueda)
         If r.Rows.Count = 0 Then Throw New ArgumentException("Búsqueda no definida: " & TipoBusqueda)
+        ' Given filters also name the query's columns under other aliases (b., p., D.): they are the columns of a.
+        Filtro = Regex.Replace(If(Filtro, ""), "'[^']*'|(?<![\w.])([A-Za-z_]\w*)\.(?=[A-Za-z_])",
+                               Function(m) If(m.Groups(1).Success AndAlso m.Groups(1).Value.ToLower() <> "dbo", "a.", m.Value))
         Dim sql = "SELECT * FROM (" & CStr(r.Rows(0)("consulta")) & ") a WHERE 1 = 1" & Datos.Filtro(Filtro)
         Dim texto = If(Cadena, "").Trim()
         If texto <> "" Then
