@@ -12,6 +12,7 @@ Partial Public Class CierreCaja
 
     Sub CambioMoneda()
         Dim frm As New CambioDineroEdit
+        frm.Id_Registro = 0
         frm.ShowDialog()
         Buscar()
     End Sub

@@ -1,6 +1,7 @@
 ﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
 Partial Class DepositosGarantiasEdit
     Private components As System.ComponentModel.IContainer
+    Friend WithEvents LabelControl1, LabelControl2, LabelControl3, LabelControl4, LabelControl5, LabelControl6, LabelControl7 As DevExpress.XtraEditors.LabelControl
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
@@ -77,6 +78,13 @@ Partial Class DepositosGarantiasEdit
         Me.txtNumeroOperacion = New DevExpress.XtraEditors.TextEdit()
         Me.cboVendedor = New Mantenimientos.Win.UC_Buscador_Nuevo()
         Me.GridColumn2 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl5 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
+        Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
         Me.SuspendLayout()
         Me.BarManager1.Form = Me
         Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar1, Me.ClipboardBar1, Me.FontBar1, Me.ParagraphBar1})
@@ -85,183 +93,221 @@ Partial Class DepositosGarantiasEdit
         Me.barDockControlTop.Manager = Me.BarManager1
         Me.Bar1.BarName = "Bar1"
         Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnGuardar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir), New DevExpress.XtraBars.LinkPersistInfo(Me.SetSesquialteralParagraphSpacingItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetDoubleParagraphSpacingItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowLineSpacingFormItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.AddSpacingBeforeParagraphItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.RemoveSpacingBeforeParagraphItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.AddSpacingAfterParagraphItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.RemoveSpacingAfterParagraphItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleBulletedListItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleNumberingListItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleMultiLevelListItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.DecreaseIndentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.IncreaseIndentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleShowWhitespaceItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowParagraphFormItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ChangeStyleItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.FindItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ReplaceItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAgregar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEliminar)})
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnAgregar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEliminar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnGuardar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir)})
         Me.Bar1.Text = "Bar1"
+        Me.ParagraphBar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SetSesquialteralParagraphSpacingItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetDoubleParagraphSpacingItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowLineSpacingFormItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.AddSpacingBeforeParagraphItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.RemoveSpacingBeforeParagraphItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.AddSpacingAfterParagraphItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.RemoveSpacingAfterParagraphItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleBulletedListItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleNumberingListItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleMultiLevelListItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.DecreaseIndentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.IncreaseIndentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleShowWhitespaceItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowParagraphFormItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ChangeStyleItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.FindItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ReplaceItem1)})
         Me.ClipboardBar1.BarName = "ClipboardBar1"
-        Me.ClipboardBar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
-        Me.ClipboardBar1.Text = "ClipboardBar1"
+        Me.ClipboardBar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
         Me.FontBar1.BarName = "FontBar1"
-        Me.FontBar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
-        Me.FontBar1.Text = "FontBar1"
+        Me.FontBar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
         Me.ParagraphBar1.BarName = "ParagraphBar1"
-        Me.ParagraphBar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Bottom
-        Me.ParagraphBar1.Text = "ParagraphBar1"
-        Me.btnGuardar.Caption = "Guardar"
-        Me.btnSalir.Caption = "Salir"
-        Me.SetSesquialteralParagraphSpacingItem1.Caption = "Set Sesquialteral Paragraph Spacing Item1"
-        Me.SetDoubleParagraphSpacingItem1.Caption = "Set Double Paragraph Spacing Item1"
-        Me.ShowLineSpacingFormItem1.Caption = "Show Line Spacing Form Item1"
-        Me.AddSpacingBeforeParagraphItem1.Caption = "Add Spacing Before Paragraph Item1"
-        Me.RemoveSpacingBeforeParagraphItem1.Caption = "Remove Spacing Before Paragraph Item1"
-        Me.AddSpacingAfterParagraphItem1.Caption = "Add Spacing After Paragraph Item1"
-        Me.RemoveSpacingAfterParagraphItem1.Caption = "Remove Spacing After Paragraph Item1"
-        Me.ToggleBulletedListItem1.Caption = "Toggle Bulleted List Item1"
-        Me.ToggleNumberingListItem1.Caption = "Toggle Numbering List Item1"
-        Me.ToggleMultiLevelListItem1.Caption = "Toggle Multi Level List Item1"
-        Me.DecreaseIndentItem1.Caption = "Decrease Indent Item1"
-        Me.IncreaseIndentItem1.Caption = "Increase Indent Item1"
-        Me.ToggleShowWhitespaceItem1.Caption = "Toggle Show Whitespace Item1"
-        Me.ShowParagraphFormItem1.Caption = "Show Paragraph Form Item1"
-        Me.ChangeStyleItem1.Caption = "Change Style Item1"
-        Me.FindItem1.Caption = "Find Item1"
-        Me.ReplaceItem1.Caption = "Replace Item1"
+        Me.ParagraphBar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
         Me.btnAgregar.Caption = "Agregar"
         Me.btnEliminar.Caption = "Eliminar"
+        Me.btnGuardar.Caption = "Guardar"
+        Me.btnSalir.Caption = "Salir"
+        Me.SetSesquialteralParagraphSpacingItem1.Caption = "Interlineado 1,5"
+        Me.SetDoubleParagraphSpacingItem1.Caption = "Interlineado doble"
+        Me.ShowLineSpacingFormItem1.Caption = "Interlineado..."
+        Me.AddSpacingBeforeParagraphItem1.Caption = "Espacio antes"
+        Me.RemoveSpacingBeforeParagraphItem1.Caption = "Quitar espacio antes"
+        Me.AddSpacingAfterParagraphItem1.Caption = "Espacio después"
+        Me.RemoveSpacingAfterParagraphItem1.Caption = "Quitar espacio después"
+        Me.ToggleBulletedListItem1.Caption = "Viñetas"
+        Me.ToggleNumberingListItem1.Caption = "Numeración"
+        Me.ToggleMultiLevelListItem1.Caption = "Lista multinivel"
+        Me.DecreaseIndentItem1.Caption = "Reducir sangría"
+        Me.IncreaseIndentItem1.Caption = "Aumentar sangría"
+        Me.ToggleShowWhitespaceItem1.Caption = "Mostrar espacios"
+        Me.ShowParagraphFormItem1.Caption = "Párrafo..."
+        Me.ChangeStyleItem1.Caption = "Estilo"
+        Me.FindItem1.Caption = "Buscar"
+        Me.ReplaceItem1.Caption = "Reemplazar"
         Me.GridControl4.MainView = Me.GridView4
         Me.GridView4.GridControl = Me.GridControl4
         Me.GridControl1.MainView = Me.GridView1
         Me.GridView1.GridControl = Me.GridControl1
-        Me.GridControl4.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemRichEditStyleEdit1, Me.cbUM, Me.txtDec, Me.cbPartida})
-        Me.GridView4.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn13, Me.GridColumn5, Me.GridColumn6, Me.GridColumn7, Me.ColCajas, Me.ColBotellas, Me.GridColumn11, Me.ColCantidad, Me.GridColumn1, Me.GridColumn2})
-        Me.GridColumn13.Caption = "Grid Column13"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemRichEditStyleEdit1, Me.cbUM, Me.txtDec, Me.cbPartida})
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn13, Me.GridColumn5, Me.GridColumn6, Me.GridColumn7, Me.ColCajas, Me.ColBotellas, Me.ColCantidad, Me.GridColumn1})
+        Me.GridColumn13.Caption = "Item"
+        Me.GridColumn13.FieldName = "secuencia"
+        Me.GridColumn13.OptionsColumn.AllowEdit = False
         Me.GridColumn13.Visible = True
         Me.GridColumn13.VisibleIndex = 0
-        Me.GridColumn5.Caption = "Grid Column5"
+        Me.GridColumn5.Caption = "Código"
+        Me.GridColumn5.FieldName = "codigo_producto"
+        Me.GridColumn5.OptionsColumn.AllowEdit = False
         Me.GridColumn5.Visible = True
         Me.GridColumn5.VisibleIndex = 1
-        Me.GridColumn6.Caption = "Grid Column6"
+        Me.GridColumn6.Caption = "Producto"
+        Me.GridColumn6.FieldName = "producto"
+        Me.GridColumn6.OptionsColumn.AllowEdit = False
         Me.GridColumn6.Visible = True
         Me.GridColumn6.VisibleIndex = 2
-        Me.GridColumn7.Caption = "Grid Column7"
+        Me.GridColumn7.Caption = "U.M."
+        Me.GridColumn7.FieldName = "codigo_unimed"
+        Me.GridColumn7.ColumnEdit = Me.cbUM
+        Me.GridColumn7.OptionsColumn.AllowEdit = False
         Me.GridColumn7.Visible = True
         Me.GridColumn7.VisibleIndex = 3
         Me.ColCajas.Caption = "Cajas"
-        Me.ColCajas.FieldName = "Cajas"
+        Me.ColCajas.FieldName = "cajas"
         Me.ColCajas.Visible = True
         Me.ColCajas.VisibleIndex = 4
         Me.ColBotellas.Caption = "Botellas"
-        Me.ColBotellas.FieldName = "Botellas"
+        Me.ColBotellas.FieldName = "botellas"
         Me.ColBotellas.Visible = True
         Me.ColBotellas.VisibleIndex = 5
-        Me.GridColumn11.Caption = "Grid Column11"
-        Me.GridColumn11.Visible = True
-        Me.GridColumn11.VisibleIndex = 6
         Me.ColCantidad.Caption = "Cantidad"
-        Me.ColCantidad.FieldName = "Cantidad"
+        Me.ColCantidad.FieldName = "cantidad"
+        Me.ColCantidad.ColumnEdit = Me.txtDec
         Me.ColCantidad.Visible = True
-        Me.ColCantidad.VisibleIndex = 7
-        Me.GridColumn1.Caption = "Grid Column1"
+        Me.ColCantidad.VisibleIndex = 6
+        Me.GridColumn1.Caption = "Importe"
+        Me.GridColumn1.FieldName = "importe"
+        Me.GridColumn1.ColumnEdit = Me.txtDec
         Me.GridColumn1.Visible = True
-        Me.GridColumn1.VisibleIndex = 8
-        Me.GridColumn2.Caption = "Grid Column2"
-        Me.GridColumn2.Visible = True
-        Me.GridColumn2.VisibleIndex = 9
+        Me.GridColumn1.VisibleIndex = 7
+        Me.cbUM.DisplayMember = "unidad_medida"
+        Me.cbUM.ValueMember = "codigo_unimed"
         Me.XtraTabControl1.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.XtraTabPage1, Me.XtraTabPage2, Me.XtraTabPage3, Me.XtraTabPage4})
-        Me.XtraTabPage1.Text = "Xtra Tab Page1"
-        Me.XtraTabPage2.Text = "Xtra Tab Page2"
-        Me.XtraTabPage3.Text = "Xtra Tab Page3"
-        Me.XtraTabPage4.Text = "Xtra Tab Page4"
-        Me.txtImportePrestamo.Location = New System.Drawing.Point(12, 40)
-        Me.txtImportePrestamo.Name = "txtImportePrestamo"
-        Me.txtImportePrestamo.Size = New System.Drawing.Size(240, 22)
-        Me.cboGarantia.Location = New System.Drawing.Point(272, 40)
-        Me.cboGarantia.Name = "cboGarantia"
-        Me.cboGarantia.Size = New System.Drawing.Size(240, 22)
-        Me.txtGlosa.Location = New System.Drawing.Point(532, 40)
-        Me.txtGlosa.Name = "txtGlosa"
-        Me.txtGlosa.Size = New System.Drawing.Size(240, 22)
-        Me.deFechaInicio.Location = New System.Drawing.Point(12, 70)
-        Me.deFechaInicio.Name = "deFechaInicio"
-        Me.deFechaInicio.Size = New System.Drawing.Size(240, 22)
-        Me.cboClientes.Location = New System.Drawing.Point(272, 70)
+        Me.XtraTabPage1.Text = "Productos"
+        Me.XtraTabPage2.Text = "Ingreso a Caja"
+        Me.XtraTabPage3.Text = "Depósitos"
+        Me.XtraTabPage4.Text = "Contrato"
+        Me.LabelControl1.Location = New System.Drawing.Point(12, 43)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Text = "Cliente :"
+        Me.cboClientes.Location = New System.Drawing.Point(100, 40)
         Me.cboClientes.Name = "cboClientes"
-        Me.cboClientes.Size = New System.Drawing.Size(240, 22)
-        Me.txtDireccion.Location = New System.Drawing.Point(532, 70)
-        Me.txtDireccion.Name = "txtDireccion"
-        Me.txtDireccion.Size = New System.Drawing.Size(240, 22)
-        Me.txtRuc.Location = New System.Drawing.Point(12, 100)
+        Me.cboClientes.Size = New System.Drawing.Size(330, 22)
+        Me.LabelControl2.Location = New System.Drawing.Point(450, 43)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.Text = "RUC / DNI :"
+        Me.txtRuc.Location = New System.Drawing.Point(530, 40)
         Me.txtRuc.Name = "txtRuc"
-        Me.txtRuc.Size = New System.Drawing.Size(240, 22)
-        Me.reContrato.Location = New System.Drawing.Point(272, 100)
-        Me.reContrato.Name = "reContrato"
-        Me.reContrato.Size = New System.Drawing.Size(240, 22)
-        Me.GroupBox1.Location = New System.Drawing.Point(532, 100)
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl8.Location = New System.Drawing.Point(12, 130)
-        Me.LabelControl8.Name = "LabelControl8"
-        Me.LabelControl8.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl8.Text = "Label Control8"
-        Me.LabelControl9.Location = New System.Drawing.Point(272, 130)
-        Me.LabelControl9.Name = "LabelControl9"
-        Me.LabelControl9.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl9.Text = "Label Control9"
-        Me.LabelControl10.Location = New System.Drawing.Point(532, 130)
-        Me.LabelControl10.Name = "LabelControl10"
-        Me.LabelControl10.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl10.Text = "Label Control10"
-        Me.LabelControl11.Location = New System.Drawing.Point(12, 160)
-        Me.LabelControl11.Name = "LabelControl11"
-        Me.LabelControl11.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl11.Text = "Label Control11"
-        Me.LabelControl12.Location = New System.Drawing.Point(272, 160)
-        Me.LabelControl12.Name = "LabelControl12"
-        Me.LabelControl12.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl12.Text = "Label Control12"
-        Me.deFechaEmision.Location = New System.Drawing.Point(532, 160)
-        Me.deFechaEmision.Name = "deFechaEmision"
-        Me.deFechaEmision.Size = New System.Drawing.Size(240, 22)
-        Me.rgTipo.Location = New System.Drawing.Point(12, 190)
-        Me.rgTipo.Name = "rgTipo"
-        Me.rgTipo.Size = New System.Drawing.Size(240, 22)
-        Me.cbCaja.Location = New System.Drawing.Point(272, 190)
-        Me.cbCaja.Name = "cbCaja"
-        Me.cbCaja.Size = New System.Drawing.Size(240, 22)
-        Me.txtImporte.Location = New System.Drawing.Point(532, 190)
-        Me.txtImporte.Name = "txtImporte"
-        Me.txtImporte.Size = New System.Drawing.Size(240, 22)
-        Me.txtNumeroOperacion.Location = New System.Drawing.Point(12, 220)
-        Me.txtNumeroOperacion.Name = "txtNumeroOperacion"
-        Me.txtNumeroOperacion.Size = New System.Drawing.Size(240, 22)
-        Me.cboVendedor.Location = New System.Drawing.Point(272, 220)
-        Me.cboVendedor.Name = "cboVendedor"
-        Me.cboVendedor.Size = New System.Drawing.Size(240, 22)
-        Me.XtraTabControl1.Location = New System.Drawing.Point(12, 250)
+        Me.txtRuc.Size = New System.Drawing.Size(150, 22)
+        Me.LabelControl3.Location = New System.Drawing.Point(12, 71)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Text = "Dirección :"
+        Me.txtDireccion.Location = New System.Drawing.Point(100, 68)
+        Me.txtDireccion.Name = "txtDireccion"
+        Me.txtDireccion.Size = New System.Drawing.Size(580, 22)
+        Me.LabelControl4.Location = New System.Drawing.Point(12, 99)
+        Me.LabelControl4.Name = "LabelControl4"
+        Me.LabelControl4.Text = "Fecha :"
+        Me.deFechaInicio.Location = New System.Drawing.Point(100, 96)
+        Me.deFechaInicio.Name = "deFechaInicio"
+        Me.deFechaInicio.Size = New System.Drawing.Size(130, 22)
+        Me.LabelControl5.Location = New System.Drawing.Point(250, 99)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Text = "Garantía :"
+        Me.cboGarantia.Location = New System.Drawing.Point(330, 96)
+        Me.cboGarantia.Name = "cboGarantia"
+        Me.cboGarantia.Size = New System.Drawing.Size(262, 22)
+        Me.LabelControl6.Location = New System.Drawing.Point(530, 99)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Text = "Importe :"
+        Me.txtImportePrestamo.Location = New System.Drawing.Point(600, 96)
+        Me.txtImportePrestamo.Name = "txtImportePrestamo"
+        Me.txtImportePrestamo.Size = New System.Drawing.Size(130, 22)
+        Me.LabelControl7.Location = New System.Drawing.Point(12, 127)
+        Me.LabelControl7.Name = "LabelControl7"
+        Me.LabelControl7.Text = "Glosa :"
+        Me.txtGlosa.Location = New System.Drawing.Point(100, 124)
+        Me.txtGlosa.Name = "txtGlosa"
+        Me.txtGlosa.Size = New System.Drawing.Size(630, 22)
+        Me.txtRuc.Properties.ReadOnly = True
+        Me.txtDireccion.Properties.ReadOnly = True
+        Me.cboClientes.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Clientes
+        Me.cboGarantia.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.garantias
+        Me.cboVendedor.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Vendedor
+        Me.XtraTabControl1.Location = New System.Drawing.Point(12, 156)
         Me.XtraTabControl1.Name = "XtraTabControl1"
-        Me.XtraTabControl1.Size = New System.Drawing.Size(760, 300)
-        Me.GridControl4.Location = New System.Drawing.Point(12, 560)
-        Me.GridControl4.Name = "GridControl4"
-        Me.GridControl4.Size = New System.Drawing.Size(760, 300)
-        Me.GridControl1.Location = New System.Drawing.Point(12, 870)
+        Me.XtraTabControl1.Size = New System.Drawing.Size(760, 330)
+        Me.XtraTabControl1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.Size = New System.Drawing.Size(760, 300)
-        Me.Controls.Add(Me.txtImportePrestamo)
-        Me.Controls.Add(Me.cboGarantia)
-        Me.Controls.Add(Me.txtGlosa)
-        Me.Controls.Add(Me.deFechaInicio)
-        Me.Controls.Add(Me.cboClientes)
+        Me.XtraTabPage1.Controls.Add(Me.GridControl1)
+        Me.GridControl4.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl4.Name = "GridControl4"
+        Me.XtraTabPage3.Controls.Add(Me.GridControl4)
+        Me.reContrato.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.reContrato.Name = "reContrato"
+        Me.XtraTabPage4.Controls.Add(Me.reContrato)
+        Me.GroupBox1.Text = "Depósito del anticipo en caja"
+        Me.GroupBox1.Location = New System.Drawing.Point(8, 8)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(560, 200)
+        Me.XtraTabPage2.Controls.Add(Me.GroupBox1)
+        Me.LabelControl8.Location = New System.Drawing.Point(12, 23)
+        Me.LabelControl8.Name = "LabelControl8"
+        Me.LabelControl8.Text = "Fecha :"
+        Me.deFechaEmision.Location = New System.Drawing.Point(120, 20)
+        Me.deFechaEmision.Name = "deFechaEmision"
+        Me.deFechaEmision.Size = New System.Drawing.Size(150, 22)
+        Me.GroupBox1.Controls.Add(Me.LabelControl8)
+        Me.GroupBox1.Controls.Add(Me.deFechaEmision)
+        Me.LabelControl9.Location = New System.Drawing.Point(12, 53)
+        Me.LabelControl9.Name = "LabelControl9"
+        Me.LabelControl9.Text = "Caja :"
+        Me.cbCaja.Location = New System.Drawing.Point(120, 50)
+        Me.cbCaja.Name = "cbCaja"
+        Me.cbCaja.Size = New System.Drawing.Size(300, 22)
+        Me.GroupBox1.Controls.Add(Me.LabelControl9)
+        Me.GroupBox1.Controls.Add(Me.cbCaja)
+        Me.LabelControl10.Location = New System.Drawing.Point(12, 83)
+        Me.LabelControl10.Name = "LabelControl10"
+        Me.LabelControl10.Text = "Importe :"
+        Me.txtImporte.Location = New System.Drawing.Point(120, 80)
+        Me.txtImporte.Name = "txtImporte"
+        Me.txtImporte.Size = New System.Drawing.Size(150, 22)
+        Me.GroupBox1.Controls.Add(Me.LabelControl10)
+        Me.GroupBox1.Controls.Add(Me.txtImporte)
+        Me.LabelControl11.Location = New System.Drawing.Point(12, 113)
+        Me.LabelControl11.Name = "LabelControl11"
+        Me.LabelControl11.Text = "Nro. Operación :"
+        Me.txtNumeroOperacion.Location = New System.Drawing.Point(120, 110)
+        Me.txtNumeroOperacion.Name = "txtNumeroOperacion"
+        Me.txtNumeroOperacion.Size = New System.Drawing.Size(200, 22)
+        Me.GroupBox1.Controls.Add(Me.LabelControl11)
+        Me.GroupBox1.Controls.Add(Me.txtNumeroOperacion)
+        Me.LabelControl12.Location = New System.Drawing.Point(12, 143)
+        Me.LabelControl12.Name = "LabelControl12"
+        Me.LabelControl12.Text = "Vendedor :"
+        Me.cboVendedor.Location = New System.Drawing.Point(120, 140)
+        Me.cboVendedor.Name = "cboVendedor"
+        Me.cboVendedor.Size = New System.Drawing.Size(300, 22)
+        Me.GroupBox1.Controls.Add(Me.LabelControl12)
+        Me.GroupBox1.Controls.Add(Me.cboVendedor)
+        Me.rgTipo.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Anticipo"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Regularización")})
+        Me.rgTipo.EditValue = 1
+        Me.rgTipo.Location = New System.Drawing.Point(440, 20)
+        Me.rgTipo.Name = "rgTipo"
+        Me.rgTipo.Size = New System.Drawing.Size(110, 60)
+        Me.GroupBox1.Controls.Add(Me.rgTipo)
+        Me.cbCaja.Properties.DisplayMember = "descripcion"
+        Me.cbCaja.Properties.ValueMember = "indice"
+        Me.txtImporte.Properties.ReadOnly = True
         Me.Controls.Add(Me.XtraTabControl1)
-        Me.Controls.Add(Me.txtDireccion)
+        Me.Controls.Add(Me.LabelControl1)
+        Me.Controls.Add(Me.LabelControl2)
+        Me.Controls.Add(Me.LabelControl3)
+        Me.Controls.Add(Me.LabelControl4)
+        Me.Controls.Add(Me.LabelControl5)
+        Me.Controls.Add(Me.LabelControl6)
+        Me.Controls.Add(Me.LabelControl7)
+        Me.Controls.Add(Me.cboClientes)
         Me.Controls.Add(Me.txtRuc)
-        Me.Controls.Add(Me.reContrato)
-        Me.Controls.Add(Me.GridControl4)
-        Me.Controls.Add(Me.GridControl1)
-        Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.LabelControl8)
-        Me.Controls.Add(Me.LabelControl9)
-        Me.Controls.Add(Me.LabelControl10)
-        Me.Controls.Add(Me.LabelControl11)
-        Me.Controls.Add(Me.LabelControl12)
-        Me.Controls.Add(Me.deFechaEmision)
-        Me.Controls.Add(Me.rgTipo)
-        Me.Controls.Add(Me.cbCaja)
-        Me.Controls.Add(Me.txtImporte)
-        Me.Controls.Add(Me.txtNumeroOperacion)
-        Me.Controls.Add(Me.cboVendedor)
+        Me.Controls.Add(Me.txtDireccion)
+        Me.Controls.Add(Me.deFechaInicio)
+        Me.Controls.Add(Me.cboGarantia)
+        Me.Controls.Add(Me.txtImportePrestamo)
+        Me.Controls.Add(Me.txtGlosa)
         Me.Controls.Add(Me.barDockControlTop)
-        Me.ClientSize = New System.Drawing.Size(784, 1220)
+        Me.ClientSize = New System.Drawing.Size(784, 500)
         Me.Name = "DepositosGarantiasEdit"
-        Me.Text = "Depositos Garantias Edit"
+        Me.Text = "Depósito en Garantía"
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

@@ -16,7 +16,16 @@ Public Class Cuenta_Banco_POS_BL
                                                         "@id", CStr(If(Id, ""))), New Cuenta_Banco_POS_BE)
     End Function
 
+    ''' <summary>A new register (the screen has no key fields): the bank of the setting codigo_banco and the next account number of that bank.</summary>
     Public Shared Function Nuevo(ByVal BE As Cuenta_Banco_POS_BE) As Boolean
+        If String.IsNullOrEmpty(BE.Codigo_Banco) Then BE.Codigo_Banco = If(ConfigurationManager.AppSettings("codigo_banco"), "01")
+        If String.IsNullOrEmpty(BE.Cuenta_Banco) Then
+            Dim ultimo As Integer = 0
+            For Each r As DataRow In Datos.Tabla("SELECT cuenta_banco FROM cuenta_banco_pos WHERE codigo_banco = @b", "@b", BE.Codigo_Banco).Rows
+                ultimo = Math.Max(ultimo, CInt(Val(r(0))))
+            Next
+            BE.Cuenta_Banco = (ultimo + 1).ToString("0000")
+        End If
         BE.Idauditoria = Datos.Auditar(0, "CREACION")
         Return Datos.Ejecutar("INSERT INTO cuenta_banco_pos (codigo_banco, cuenta_banco, descripcion, serie_impresora, serie_documento, numero_actual, nombre_pc_caja, puerto_impresion, " &
                               "flag_touch_panel, idempresa, idsucursal, codigo_estado, idauditoria) VALUES (@Codigo_Banco, @Cuenta_Banco, @Descripcion, @Serie_Impresora, @Serie_Documento, " &

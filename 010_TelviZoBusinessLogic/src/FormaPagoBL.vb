@@ -1,8 +1,9 @@
 ''' <summary>Payment terms of documents (forma_pago: codigo_forpag, forma_pago, nro_dias of credit).</summary>
 Public Class FormaPagoBL
 
+    ''' <summary>The active terms; flag_credito 'S' marks a term with days of credit.</summary>
     Public Shared Function listarTodos() As DataTable
-        Return Datos.Tabla("SELECT codigo_forpag, forma_pago, nro_dias, flag_pos, codigo_estado, idauditoria FROM forma_pago WHERE codigo_estado = '01' ORDER BY codigo_forpag")
+        Return Datos.Tabla("SELECT codigo_forpag, forma_pago, nro_dias, flag_pos, CASE WHEN nro_dias > 0 THEN 'S' ELSE 'N' END AS flag_credito, codigo_estado, idauditoria FROM forma_pago WHERE codigo_estado = '01' ORDER BY codigo_forpag")
     End Function
 
     ''' <summary>The terms offered at the point of sale.</summary>

@@ -12,7 +12,7 @@ Public Class RPTComercial_BL
         Return Datos.Tabla("SELECT d.fecha AS ""Fecha"", d.sucursal AS ""TiendaRP"", d.caja AS ""CajaTortevex"", d.ticket AS ""TransaccionTortevex"", d.valor_venta AS ""MontoTortevex"", " &
             "c.documento AS ""TransaccionTortevexReg"", c.codigo_movimiento_caja AS ""CajaTortevexReg"", c.importe_total AS ""MontoSB"", d.codigo_producto, d.cantidad FROM liquidacion_consignacion_detalle d " &
             "LEFT JOIN cabecera_documento c ON c.referencia = d.ticket AND c.codigo_estado <> '05' WHERE d.idsucursal = @s AND CAST(d.fecha AS date) = CAST(@f AS date) ORDER BY d.ticket",
-            "@s", CInt(Val(If(IdSucursal, 0))), "@f", Fecha)
+            "@s", CInt(Val(If(IdSucursal, 0))), "@f", If(IsDate(Fecha), CDate(Fecha), CObj(DBNull.Value)))
     End Function
 
     ''' <summary>Payments of the stores' sales (T1 the document, T2 its payment) in the period; Filtro is given SQL over T1 and T2.</summary>

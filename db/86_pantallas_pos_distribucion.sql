@@ -1,0 +1,6 @@
+-- Screens of the point of sale and distribution: the guarantee finder of DepositosGarantiasEdit (UC_Buscador_Nuevo
+-- kind garantias 48). A deposit in guarantee backs a loan of assets (comodato: crates and bottles lent to a customer),
+-- so the guarantee picked is the open loan, shown by its number and customer.
+INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
+    (48, 'idcomodato', 'comodato', 'Garantías', 'SELECT a.idcomodato, CAST(a.serie AS varchar(10)) || ''-'' || CAST(a.numero_documento AS varchar(10)) || '' '' || COALESCE(p.persona, '''') AS comodato, a.idpersona, a.fecha_emision, a.observacion FROM comodato a LEFT JOIN persona p ON p.idpersona = a.idpersona WHERE a.codigo_estado = ''01''')
+ON CONFLICT DO NOTHING;
