@@ -164,6 +164,8 @@ INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abrevi
     (8, 'INGRESO POR CONSIGNACION', 'CONS-I', 'E', 7, 'N', 'N', 'S', 'N');
 SELECT setval(pg_get_serial_sequence('mb_demo.almacen_movimiento', 'idmovimiento'), 8);
 INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT a.idalmacen, m.idmovimiento FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
+-- The administrator may read, write and annul every movement in the demo warehouses (only user Q edits privileges on screen)
+INSERT INTO mb_demo.almacen_privilegio (idalmacen, codigo_usuario, idmovimiento, flag_r, flag_w, flag_d) SELECT a.idalmacen, 'ADMIN', m.idmovimiento, 'S', 'S', 'S' FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
 INSERT INTO mb_demo.almacen_empresa (idalmacen, idempresa) VALUES (1, 1), (2, 1);
 INSERT INTO mb_demo.tipo_cola (idtipocola, descripcion) VALUES (1, 'PEDIDOS'), (2, 'TRANSFERENCIAS'), (3, 'REPOSICIONES');
 INSERT INTO mb_demo.separacion_tipo (idseparacion_tipo, separacion_tipo) VALUES (1, 'RESERVA PARA CLIENTE'), (2, 'RESERVA PARA EVENTO'), (3, 'RESERVA PARA TIENDA');

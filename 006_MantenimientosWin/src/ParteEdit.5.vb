@@ -296,8 +296,61 @@ Partial Public Class ParteEdit
         End If
     End Sub
 
+    ''' <summary>
+    ''' _IdOrden must be set and TB must already have the detail columns. Loads the lines still pending on the order,
+    ''' as Cargar_Requerimiento does for a requirement, at the order's price.
+    ''' </summary>
     Public Sub Cargar_Orden_Compra()
         Try
+            BE_OC = Compra_Orden_BL.Obtener_Cabecera(_IdOrden)
+            ' For example, order 42 gives "OC 001-0000042", as the order screen numbers it.
+            Documento_Referencia = "OC 001-" & BE_OC.Numero_Orden.ToString("0000000")
+            IdAuditoria_Orden = BE_OC.IdAuditoria
+            txtObs.EditValue = "GENERAR PARTE DE ENTRADA DE LA ORDEN DE COMPRA N° " & Documento_Referencia
+            cbMoneda.EditValue = BE_OC.Codigo_Moneda
+            ' The supplier of the order (rgTPersona stays on Proveedor).
+            busAuxiliar.Codigo = BE_OC.IdPersona
+
+            TB_OC = Compra_Orden_BL.Listar_Todos_Detalles(_IdOrden)
+            If TB_OC.Rows.Count > 0 Then cbAlmacen.EditValue = TB_OC.Rows(0)("idalmacen")
+
+            For Each DR_OC As DataRow In TB_OC.Rows
+                If DR_OC("cantidad") > DR_OC("cantidad_atendida") Then
+                    Dim DR_Det As DataRow = TB.NewRow
+                    DR_Det("secuencia") = TB.Rows.Count + 1
+                    DR_Det("codigo_producto") = DR_OC("codigo_producto")
+                    DR_Det("producto") = DR_OC("producto")
+                    DR_Det("codigo_unimed") = DR_OC("codigo_unimed")
+                    DR_Det("codigo_barras") = DR_OC("codigo_barras")
+                    DR_Det("flag_inafecto") = DR_OC("flag_inafecto")
+                    DR_Det("stock_fecha") = Kardex_BL.buscarStock(DR_OC("codigo_producto"), DR_OC("idalmacen"))
+                    ' The pending quantity: ordered 10 with 4 received gives 6.
+                    DR_Det("cantidad") = DR_OC("cantidad") - DR_OC("cantidad_atendida")
+                    DR_Det("cantidad_oc") = DR_Det("cantidad")
+                    DR_Det("cantidad_atendida_orden_compra") = DR_Det("cantidad")
+                    DR_Det("cantidad_req") = 0.0
+                    DR_Det("cantidad_atendida_requerimiento") = 0.0
+                    ' The order's price, less its discount, in the order's currency; the costs in soles and
+                    ' dollars at the form's rate, as the entry from the order's products does.
+                    DR_Det("precio_unitario") = DR_OC("precio_unitario") * (1 - DR_OC("porc_descuento") / 100)
+                    If BE_OC.Codigo_Moneda = "02" Then
+                        DR_Det("costo_movimientod") = DR_Det("precio_unitario") * DR_Det("cantidad")
+                        DR_Det("costo_movimiento") = DR_Det("costo_movimientod") * txtTipoCambio.EditValue
+                    Else
+                        DR_Det("costo_movimiento") = DR_Det("precio_unitario") * DR_Det("cantidad")
+                        DR_Det("costo_movimientod") = DR_Det("costo_movimiento") / txtTipoCambio.EditValue
+                    End If
+                    DR_Det("idorden") = _IdOrden
+                    DR_Det("idrequerimiento") = 0
+                    DR_Det("idsolicitud") = DR_OC("idsolicitud")
+                    DR_Det("idmaquinaria") = DR_OC("idmaquinaria")
+                    DR_Det("partida") = DR_OC("partida")
+                    TB.Rows.Add(DR_Det)
+                End If
+            Next
+
+            GridView1.RefreshData()
+            GridView1.BestFitColumns()
 
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)

@@ -1,4 +1,4 @@
-﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+﻿' Written for the build: the form's first designer code is lost; this lays out the controls its code uses, each label beside its field.
 Partial Class ParteEditMovInternos
 
     <System.Diagnostics.DebuggerStepThrough()>
@@ -144,7 +144,7 @@ Partial Class ParteEditMovInternos
         Me.SuspendLayout()
         Me.BarManager1.Form = Me
         Me.BarManager1.Bars.AddRange(New DevExpress.XtraBars.Bar() {Me.Bar2})
-        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnGrabar, Me.btnSalir, Me.btnExportar, Me.btnNuevo, Me.btnRepcepcionar, Me.btnImprimir, Me.btnAgregarVarios, Me.btnEliminar, Me.btnImprimirDirecto, Me.btnImportar, Me.btnRecalcular, Me.beProgreso, Me.BarSubItem1, Me.btnVerKardex, Me.btnVerAsiento, Me.btnAuditoria, Me.btnImprimirTicket})
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnNuevo, Me.btnGrabar, Me.btnAgregarVarios, Me.btnEliminar, Me.btnRepcepcionar, Me.btnImprimir, Me.btnImprimirDirecto, Me.btnImprimirTicket, Me.btnExportar, Me.btnImportar, Me.btnVerKardex, Me.btnVerAsiento, Me.btnAuditoria, Me.btnRecalcular, Me.BarSubItem1, Me.beProgreso, Me.btnSalir})
         Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
         Me.barDockControlTop.Manager = Me.BarManager1
         Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
@@ -155,21 +155,21 @@ Partial Class ParteEditMovInternos
         Me.barDockControlRight.Manager = Me.BarManager1
         Me.Bar2.BarName = "Bar2"
         Me.Bar2.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.Bar2.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnGrabar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExportar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnNuevo), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRepcepcionar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnImprimir), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAgregarVarios), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEliminar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnImprimirDirecto), New DevExpress.XtraBars.LinkPersistInfo(Me.btnImportar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRecalcular), New DevExpress.XtraBars.LinkPersistInfo(Me.beProgreso), New DevExpress.XtraBars.LinkPersistInfo(Me.BarSubItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.btnVerKardex), New DevExpress.XtraBars.LinkPersistInfo(Me.btnVerAsiento), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAuditoria), New DevExpress.XtraBars.LinkPersistInfo(Me.btnImprimirTicket)})
+        Me.Bar2.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnNuevo), New DevExpress.XtraBars.LinkPersistInfo(Me.btnGrabar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAgregarVarios), New DevExpress.XtraBars.LinkPersistInfo(Me.btnEliminar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRepcepcionar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnImprimir), New DevExpress.XtraBars.LinkPersistInfo(Me.btnImprimirDirecto), New DevExpress.XtraBars.LinkPersistInfo(Me.btnImprimirTicket), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExportar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnImportar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnVerKardex), New DevExpress.XtraBars.LinkPersistInfo(Me.btnVerAsiento), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAuditoria), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRecalcular), New DevExpress.XtraBars.LinkPersistInfo(Me.BarSubItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.beProgreso), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir)})
         Me.Bar2.Text = "Bar2"
         Me.btnGrabar.Caption = "Grabar"
         Me.btnSalir.Caption = "Salir"
         Me.btnExportar.Caption = "Exportar"
         Me.btnNuevo.Caption = "Nuevo"
-        Me.btnRepcepcionar.Caption = "Repcepcionar"
+        Me.btnRepcepcionar.Caption = "Recepcionar"
         Me.btnImprimir.Caption = "Imprimir"
         Me.btnAgregarVarios.Caption = "Agregar Varios"
         Me.btnEliminar.Caption = "Eliminar"
         Me.btnImprimirDirecto.Caption = "Imprimir Directo"
         Me.btnImportar.Caption = "Importar"
         Me.btnRecalcular.Caption = "Recalcular"
-        Me.beProgreso.Caption = "be Progreso"
-        Me.BarSubItem1.Caption = "Sub Item1"
+        Me.beProgreso.Caption = ""
+        Me.BarSubItem1.Caption = "Opciones"
         Me.btnVerKardex.Caption = "Ver Kardex"
         Me.btnVerAsiento.Caption = "Ver Asiento"
         Me.btnAuditoria.Caption = "Auditoria"
@@ -178,389 +178,407 @@ Partial Class ParteEditMovInternos
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.cbTipoDoc, Me.RepositoryItemRichTextEdit1, Me.RepositoryItemMarqueeProgressBar1, Me.txtNumero, Me.RepositoryItemMarqueeProgressBar3, Me.RepositoryItemMarqueeProgressBar2, Me.cbUM, Me.txtDec, Me.cbPartida, Me.cbMaquinarias, Me.txtGlosaDetalle, Me.RepositoryItemMarqueeProgressBar4, Me.cbFrentes, Me.txtLote})
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn1, Me.GridColumn2, Me.GridColumn6, Me.ColCantidad, Me.colPU, Me.colSecuencia, Me.colTotalSoles, Me.colCantOC, Me.GridColumn4, Me.GridColumn7, Me.colCantReq, Me.GridColumn8, Me.GridColumn9, Me.colStock, Me.colCodigoCompra, Me.colPartida, Me.ColCajas, Me.ColBotellas, Me.colCodigoBotella, Me.colCodigoCaja, Me.colPrecioPublico, Me.colMaquinaria, Me.colCodigoBarras, Me.colObservaciones, Me.colStockCajas, Me.colStoclBotellas, Me.colCodigoDestino, Me.colTotalDolares, Me.colFrente, Me.colLote})
-        Me.GridColumn1.Caption = "Grid Column1"
+        Me.GridColumn1.Caption = "Código"
+        Me.GridColumn1.FieldName = "codigo_producto"
+        Me.GridColumn1.Name = "GridColumn1"
         Me.GridColumn1.Visible = True
         Me.GridColumn1.VisibleIndex = 0
-        Me.GridColumn2.Caption = "Grid Column2"
+        Me.GridColumn2.Caption = "Descripción"
+        Me.GridColumn2.FieldName = "producto"
+        Me.GridColumn2.Name = "GridColumn2"
         Me.GridColumn2.Visible = True
         Me.GridColumn2.VisibleIndex = 1
-        Me.GridColumn6.Caption = "Grid Column6"
+        Me.GridColumn6.Caption = "U.M."
+        Me.GridColumn6.FieldName = "codigo_unimed"
+        Me.GridColumn6.Name = "GridColumn6"
+        Me.GridColumn6.ColumnEdit = Me.cbUM
         Me.GridColumn6.Visible = True
         Me.GridColumn6.VisibleIndex = 2
         Me.ColCantidad.Caption = "Cantidad"
-        Me.ColCantidad.FieldName = "Cantidad"
+        Me.ColCantidad.FieldName = "cantidad"
+        Me.ColCantidad.Name = "ColCantidad"
+        Me.ColCantidad.ColumnEdit = Me.txtDec
         Me.ColCantidad.Visible = True
         Me.ColCantidad.VisibleIndex = 3
-        Me.colPU.Caption = "PU"
-        Me.colPU.FieldName = "PU"
-        Me.colPU.Visible = True
-        Me.colPU.VisibleIndex = 4
-        Me.colSecuencia.Caption = "Secuencia"
-        Me.colSecuencia.FieldName = "Secuencia"
-        Me.colSecuencia.Visible = True
-        Me.colSecuencia.VisibleIndex = 5
-        Me.colTotalSoles.Caption = "Total Soles"
-        Me.colTotalSoles.FieldName = "TotalSoles"
-        Me.colTotalSoles.Visible = True
-        Me.colTotalSoles.VisibleIndex = 6
-        Me.colCantOC.Caption = "Cant OC"
-        Me.colCantOC.FieldName = "CantOC"
-        Me.colCantOC.Visible = True
-        Me.colCantOC.VisibleIndex = 7
-        Me.GridColumn4.Caption = "Grid Column4"
-        Me.GridColumn4.Visible = True
-        Me.GridColumn4.VisibleIndex = 8
-        Me.GridColumn7.Caption = "Grid Column7"
-        Me.GridColumn7.Visible = True
-        Me.GridColumn7.VisibleIndex = 9
-        Me.colCantReq.Caption = "Cant Req"
-        Me.colCantReq.FieldName = "CantReq"
-        Me.colCantReq.Visible = True
-        Me.colCantReq.VisibleIndex = 10
-        Me.GridColumn8.Caption = "Grid Column8"
-        Me.GridColumn8.Visible = True
-        Me.GridColumn8.VisibleIndex = 11
-        Me.GridColumn9.Caption = "Grid Column9"
-        Me.GridColumn9.Visible = True
-        Me.GridColumn9.VisibleIndex = 12
         Me.colStock.Caption = "Stock"
-        Me.colStock.FieldName = "Stock"
+        Me.colStock.FieldName = "stock_fecha"
+        Me.colStock.Name = "colStock"
         Me.colStock.Visible = True
-        Me.colStock.VisibleIndex = 13
-        Me.colCodigoCompra.Caption = "Codigo Compra"
-        Me.colCodigoCompra.FieldName = "CodigoCompra"
-        Me.colCodigoCompra.Visible = True
-        Me.colCodigoCompra.VisibleIndex = 14
-        Me.colPartida.Caption = "Partida"
-        Me.colPartida.FieldName = "Partida"
-        Me.colPartida.Visible = True
-        Me.colPartida.VisibleIndex = 15
-        Me.ColCajas.Caption = "Cajas"
-        Me.ColCajas.FieldName = "Cajas"
-        Me.ColCajas.Visible = True
-        Me.ColCajas.VisibleIndex = 16
-        Me.ColBotellas.Caption = "Botellas"
-        Me.ColBotellas.FieldName = "Botellas"
-        Me.ColBotellas.Visible = True
-        Me.ColBotellas.VisibleIndex = 17
-        Me.colCodigoBotella.Caption = "Codigo Botella"
-        Me.colCodigoBotella.FieldName = "CodigoBotella"
-        Me.colCodigoBotella.Visible = True
-        Me.colCodigoBotella.VisibleIndex = 18
-        Me.colCodigoCaja.Caption = "Codigo Caja"
-        Me.colCodigoCaja.FieldName = "CodigoCaja"
-        Me.colCodigoCaja.Visible = True
-        Me.colCodigoCaja.VisibleIndex = 19
-        Me.colPrecioPublico.Caption = "Precio Publico"
-        Me.colPrecioPublico.FieldName = "PrecioPublico"
-        Me.colPrecioPublico.Visible = True
-        Me.colPrecioPublico.VisibleIndex = 20
-        Me.colMaquinaria.Caption = "Maquinaria"
-        Me.colMaquinaria.FieldName = "Maquinaria"
-        Me.colMaquinaria.Visible = True
-        Me.colMaquinaria.VisibleIndex = 21
-        Me.colCodigoBarras.Caption = "Codigo Barras"
-        Me.colCodigoBarras.FieldName = "CodigoBarras"
-        Me.colCodigoBarras.Visible = True
-        Me.colCodigoBarras.VisibleIndex = 22
-        Me.colObservaciones.Caption = "Observaciones"
-        Me.colObservaciones.FieldName = "Observaciones"
+        Me.colStock.VisibleIndex = 4
+        Me.colObservaciones.Caption = "Observación"
+        Me.colObservaciones.FieldName = "glosa_detalle"
+        Me.colObservaciones.Name = "colObservaciones"
+        Me.colObservaciones.ColumnEdit = Me.txtGlosaDetalle
         Me.colObservaciones.Visible = True
-        Me.colObservaciones.VisibleIndex = 23
-        Me.colStockCajas.Caption = "Stock Cajas"
-        Me.colStockCajas.FieldName = "StockCajas"
-        Me.colStockCajas.Visible = True
-        Me.colStockCajas.VisibleIndex = 24
-        Me.colStoclBotellas.Caption = "Stocl Botellas"
-        Me.colStoclBotellas.FieldName = "StoclBotellas"
-        Me.colStoclBotellas.Visible = True
-        Me.colStoclBotellas.VisibleIndex = 25
-        Me.colCodigoDestino.Caption = "Codigo Destino"
-        Me.colCodigoDestino.FieldName = "CodigoDestino"
-        Me.colCodigoDestino.Visible = True
-        Me.colCodigoDestino.VisibleIndex = 26
-        Me.colTotalDolares.Caption = "Total Dolares"
-        Me.colTotalDolares.FieldName = "TotalDolares"
-        Me.colTotalDolares.Visible = True
-        Me.colTotalDolares.VisibleIndex = 27
-        Me.colFrente.Caption = "Frente"
-        Me.colFrente.FieldName = "Frente"
-        Me.colFrente.Visible = True
-        Me.colFrente.VisibleIndex = 28
+        Me.colObservaciones.VisibleIndex = 5
+        Me.colCodigoCompra.Caption = "Cód. Compra"
+        Me.colCodigoCompra.FieldName = "codigo_compra"
+        Me.colCodigoCompra.Name = "colCodigoCompra"
+        Me.colCodigoCompra.Visible = True
+        Me.colCodigoCompra.VisibleIndex = 6
+        Me.colCantOC.Caption = "Cant. OC"
+        Me.colCantOC.FieldName = "cantidad_oc"
+        Me.colCantOC.Name = "colCantOC"
+        Me.colCantReq.Caption = "Cant. Req."
+        Me.colCantReq.FieldName = "cantidad_req"
+        Me.colCantReq.Name = "colCantReq"
+        Me.colPU.Caption = "P.U."
+        Me.colPU.FieldName = "precio_unitario"
+        Me.colPU.Name = "colPU"
+        Me.colPU.ColumnEdit = Me.txtDec
+        Me.colTotalSoles.Caption = "Total S/"
+        Me.colTotalSoles.FieldName = "costo_movimiento"
+        Me.colTotalSoles.Name = "colTotalSoles"
+        Me.colTotalSoles.ColumnEdit = Me.txtDec
+        Me.colTotalDolares.Caption = "Total US$"
+        Me.colTotalDolares.FieldName = "costo_movimientod"
+        Me.colTotalDolares.Name = "colTotalDolares"
+        Me.colTotalDolares.ColumnEdit = Me.txtDec
+        Me.colSecuencia.Caption = "Item"
+        Me.colSecuencia.FieldName = "secuencia"
+        Me.colSecuencia.Name = "colSecuencia"
         Me.colLote.Caption = "Lote"
-        Me.colLote.FieldName = "Lote"
-        Me.colLote.Visible = True
-        Me.colLote.VisibleIndex = 29
-        Me.cmdSalir.Location = New System.Drawing.Point(12, 40)
-        Me.cmdSalir.Name = "cmdSalir"
-        Me.cmdSalir.Size = New System.Drawing.Size(240, 22)
-        Me.cmdSalir.Text = "Salir"
-        Me.ContextMenuStrip1.Location = New System.Drawing.Point(272, 40)
-        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
-        Me.ContextMenuStrip1.Size = New System.Drawing.Size(240, 22)
-        Me.GroupBox3.Location = New System.Drawing.Point(532, 40)
-        Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(240, 22)
-        Me.lblDireccionEntrega.Location = New System.Drawing.Point(12, 70)
-        Me.lblDireccionEntrega.Name = "lblDireccionEntrega"
-        Me.lblDireccionEntrega.Size = New System.Drawing.Size(240, 22)
-        Me.lblDireccionEntrega.Text = "Direccion Entrega"
-        Me.txtDireccionEntrega.Location = New System.Drawing.Point(272, 70)
-        Me.txtDireccionEntrega.Name = "txtDireccionEntrega"
-        Me.txtDireccionEntrega.Size = New System.Drawing.Size(240, 22)
-        Me.txtNumero_documento.Location = New System.Drawing.Point(532, 70)
-        Me.txtNumero_documento.Name = "txtNumero_documento"
-        Me.txtNumero_documento.Size = New System.Drawing.Size(240, 22)
-        Me.cboSeries.Location = New System.Drawing.Point(12, 100)
-        Me.cboSeries.Name = "cboSeries"
-        Me.cboSeries.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl6.Location = New System.Drawing.Point(272, 100)
-        Me.LabelControl6.Name = "LabelControl6"
-        Me.LabelControl6.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl6.Text = "Label Control6"
-        Me.lblTransportista.Location = New System.Drawing.Point(532, 100)
-        Me.lblTransportista.Name = "lblTransportista"
-        Me.lblTransportista.Size = New System.Drawing.Size(240, 22)
-        Me.lblTransportista.Text = "Transportista"
-        Me.lblSerie.Location = New System.Drawing.Point(12, 130)
-        Me.lblSerie.Name = "lblSerie"
-        Me.lblSerie.Size = New System.Drawing.Size(240, 22)
-        Me.lblSerie.Text = "Serie"
-        Me.busTransportista.Location = New System.Drawing.Point(272, 130)
-        Me.busTransportista.Name = "busTransportista"
-        Me.busTransportista.Size = New System.Drawing.Size(240, 22)
-        Me.rgTPersona.Location = New System.Drawing.Point(532, 130)
-        Me.rgTPersona.Name = "rgTPersona"
-        Me.rgTPersona.Size = New System.Drawing.Size(240, 22)
-        Me.busAuxiliar.Location = New System.Drawing.Point(12, 160)
-        Me.busAuxiliar.Name = "busAuxiliar"
-        Me.busAuxiliar.Size = New System.Drawing.Size(240, 22)
-        Me.lblRazonSocial.Location = New System.Drawing.Point(272, 160)
-        Me.lblRazonSocial.Name = "lblRazonSocial"
-        Me.lblRazonSocial.Size = New System.Drawing.Size(240, 22)
-        Me.lblRazonSocial.Text = "Razon Social"
-        Me.LabelControl1.Location = New System.Drawing.Point(532, 160)
+        Me.colLote.FieldName = "numero_lote"
+        Me.colLote.Name = "colLote"
+        Me.colLote.ColumnEdit = Me.txtLote
+        Me.colStockCajas.Caption = "Stock Cajas"
+        Me.colStockCajas.FieldName = "stock_cajas"
+        Me.colStockCajas.Name = "colStockCajas"
+        Me.colStoclBotellas.Caption = "Stock Botellas"
+        Me.colStoclBotellas.FieldName = "stock_botellas"
+        Me.colStoclBotellas.Name = "colStoclBotellas"
+        Me.colCodigoDestino.Caption = "Código Destino"
+        Me.colCodigoDestino.FieldName = "codigo_producto_conversion"
+        Me.colCodigoDestino.Name = "colCodigoDestino"
+        Me.colFrente.Caption = "Frente"
+        Me.colFrente.FieldName = "iditem_frente"
+        Me.colFrente.Name = "colFrente"
+        Me.colFrente.ColumnEdit = Me.cbFrentes
+        Me.colPartida.Caption = "Partida"
+        Me.colPartida.FieldName = "partida"
+        Me.colPartida.Name = "colPartida"
+        Me.colPartida.ColumnEdit = Me.cbPartida
+        Me.ColCajas.Caption = "Cajas"
+        Me.ColCajas.FieldName = "cajas"
+        Me.ColCajas.Name = "ColCajas"
+        Me.ColBotellas.Caption = "Botellas"
+        Me.ColBotellas.FieldName = "botellas"
+        Me.ColBotellas.Name = "ColBotellas"
+        Me.colCodigoBotella.Caption = "Código Botella"
+        Me.colCodigoBotella.FieldName = "codigo_botella"
+        Me.colCodigoBotella.Name = "colCodigoBotella"
+        Me.colCodigoCaja.Caption = "Código Caja"
+        Me.colCodigoCaja.FieldName = "codigo_caja"
+        Me.colCodigoCaja.Name = "colCodigoCaja"
+        Me.colPrecioPublico.Caption = "P. Venta"
+        Me.colPrecioPublico.FieldName = "precio_venta"
+        Me.colPrecioPublico.Name = "colPrecioPublico"
+        Me.colMaquinaria.Caption = "Maquinaria"
+        Me.colMaquinaria.FieldName = "idmaquinaria"
+        Me.colMaquinaria.Name = "colMaquinaria"
+        Me.colMaquinaria.ColumnEdit = Me.cbMaquinarias
+        Me.colCodigoBarras.Caption = "Código Barras"
+        Me.colCodigoBarras.FieldName = "codigo_barras"
+        Me.colCodigoBarras.Name = "colCodigoBarras"
+        Me.GridColumn4.Caption = "Atendido OC"
+        Me.GridColumn4.FieldName = "cantidad_atendida_orden_compra"
+        Me.GridColumn4.Name = "GridColumn4"
+        Me.GridColumn7.Caption = "Atendido Req."
+        Me.GridColumn7.FieldName = "cantidad_atendida_requerimiento"
+        Me.GridColumn7.Name = "GridColumn7"
+        Me.GridColumn8.Caption = "Orden"
+        Me.GridColumn8.FieldName = "idorden"
+        Me.GridColumn8.Name = "GridColumn8"
+        Me.GridColumn9.Caption = "Requerimiento"
+        Me.GridColumn9.FieldName = "idrequerimiento"
+        Me.GridColumn9.Name = "GridColumn9"
+        Me.cbUM.ValueMember = "codigo_unimed"
+        Me.cbUM.DisplayMember = "abreviado"
+        Me.cbPartida.ValueMember = "partida"
+        Me.cbPartida.DisplayMember = "descripcion"
+        Me.cbMaquinarias.ValueMember = "idmaquinaria"
+        Me.cbMaquinarias.DisplayMember = "maquinaria"
+        Me.cbFrentes.ValueMember = "iditem"
+        Me.cbFrentes.DisplayMember = "iditem"
+        Me.cbAlmacen.Properties.ValueMember = "idalmacen"
+        Me.cbAlmacen.Properties.DisplayMember = "almacen"
+        Me.cbMovimiento.Properties.ValueMember = "idmovimiento"
+        Me.cbMovimiento.Properties.DisplayMember = "movimiento_almacen"
+        Me.cbMoneda.Properties.ValueMember = "codigo_moneda"
+        Me.cbMoneda.Properties.DisplayMember = "moneda"
+        Me.cboSeries.Properties.ValueMember = "numero_serie"
+        Me.cboSeries.Properties.DisplayMember = "serie"
+        Me.cboAlmacenDestino.Properties.ValueMember = "idalmacen"
+        Me.cboAlmacenDestino.Properties.DisplayMember = "almacen"
+        Me.rgTPersona.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Cliente"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Proveedor")})
+        Me.rgTPersona.EditValue = 2
+        Me.busAuxiliar.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Persona
+        Me.busAuxiliar.CargarTodo = True
+        Me.busAuxiliar.Siguiente_Control = True
+        Me.busTransportista.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Transportista
+        Me.busTransportista.CargarTodo = True
+        Me.busTransportista.Siguiente_Control = True
+        Me.cboObra.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Proyecto
+        Me.cboObra.CargarTodo = True
+        Me.cboObra.Siguiente_Control = True
+        Me.cboSucursal.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Sucursal
+        Me.cboSucursal.CargarTodo = True
+        Me.cboSucursal.Siguiente_Control = True
+        Me.cboVendedor.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Vendedor
+        Me.cboVendedor.CargarTodo = True
+        Me.cboVendedor.Siguiente_Control = True
+        Me.cboEstablecimientos.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Establecimientos
+        Me.cboEstablecimientos.CargarTodo = True
+        Me.cboEstablecimientos.Siguiente_Control = True
+        Me.busDocumentoFactura.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Documento
+        Me.busDocumentoFactura.CargarTodo = True
+        Me.busDocumentoFactura.Siguiente_Control = True
+        Me.cboUsuarioReferencia.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.usuarios
+        Me.cboUsuarioReferencia.CargarTodo = True
+        Me.cboUsuarioReferencia.Siguiente_Control = True
+        Me.cboUsuarioReferencia2.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.usuarios
+        Me.cboUsuarioReferencia2.CargarTodo = True
+        Me.cboUsuarioReferencia2.Siguiente_Control = True
+        Me.cboGeneral.CargarTodo = True
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.menuModificar1, Me.menuEliminar1})
+        Me.menuModificar1.Text = "Modificar"
+        Me.menuEliminar1.Text = "Eliminar"
+        Me.GridControl1.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.LabelControl1.Location = New System.Drawing.Point(10, 43)
         Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl1.Text = "Label Control1"
-        Me.LabelControl3.Location = New System.Drawing.Point(12, 190)
-        Me.LabelControl3.Name = "LabelControl3"
-        Me.LabelControl3.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl3.Text = "Label Control3"
-        Me.txtObsxxx.Location = New System.Drawing.Point(272, 190)
-        Me.txtObsxxx.Name = "txtObsxxx"
-        Me.txtObsxxx.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl5.Location = New System.Drawing.Point(532, 190)
-        Me.LabelControl5.Name = "LabelControl5"
-        Me.LabelControl5.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl5.Text = "Label Control5"
-        Me.gbDatosAdicionales.Location = New System.Drawing.Point(12, 220)
-        Me.gbDatosAdicionales.Name = "gbDatosAdicionales"
-        Me.gbDatosAdicionales.Size = New System.Drawing.Size(240, 22)
-        Me.cboVendedor.Location = New System.Drawing.Point(272, 220)
-        Me.cboVendedor.Name = "cboVendedor"
-        Me.cboVendedor.Size = New System.Drawing.Size(240, 22)
-        Me.lblVendedor.Location = New System.Drawing.Point(532, 220)
-        Me.lblVendedor.Name = "lblVendedor"
-        Me.lblVendedor.Size = New System.Drawing.Size(240, 22)
-        Me.lblVendedor.Text = "Vendedor"
-        Me.cboGeneral.Location = New System.Drawing.Point(12, 250)
-        Me.cboGeneral.Name = "cboGeneral"
-        Me.cboGeneral.Size = New System.Drawing.Size(240, 22)
-        Me.lblVarios.Location = New System.Drawing.Point(272, 250)
-        Me.lblVarios.Name = "lblVarios"
-        Me.lblVarios.Size = New System.Drawing.Size(240, 22)
-        Me.lblVarios.Text = "Varios"
-        Me.gbReferencia.Location = New System.Drawing.Point(532, 250)
-        Me.gbReferencia.Name = "gbReferencia"
-        Me.gbReferencia.Size = New System.Drawing.Size(240, 22)
-        Me.txtNumeroDocumentoFactura.Location = New System.Drawing.Point(12, 280)
-        Me.txtNumeroDocumentoFactura.Name = "txtNumeroDocumentoFactura"
-        Me.txtNumeroDocumentoFactura.Size = New System.Drawing.Size(240, 22)
-        Me.txtSerieDocumentoFactura.Location = New System.Drawing.Point(272, 280)
-        Me.txtSerieDocumentoFactura.Name = "txtSerieDocumentoFactura"
-        Me.txtSerieDocumentoFactura.Size = New System.Drawing.Size(240, 22)
-        Me.busDocumentoFactura.Location = New System.Drawing.Point(532, 280)
-        Me.busDocumentoFactura.Name = "busDocumentoFactura"
-        Me.busDocumentoFactura.Size = New System.Drawing.Size(240, 22)
-        Me.lbDocumentoFactura.Location = New System.Drawing.Point(12, 310)
-        Me.lbDocumentoFactura.Name = "lbDocumentoFactura"
-        Me.lbDocumentoFactura.Size = New System.Drawing.Size(240, 22)
-        Me.lbDocumentoFactura.Text = "Documento Factura"
-        Me.lbNumeroDocumentoFactura.Location = New System.Drawing.Point(272, 310)
-        Me.lbNumeroDocumentoFactura.Name = "lbNumeroDocumentoFactura"
-        Me.lbNumeroDocumentoFactura.Size = New System.Drawing.Size(240, 22)
-        Me.lbNumeroDocumentoFactura.Text = "Numero Documento Factura"
-        Me.cboObra.Location = New System.Drawing.Point(532, 310)
-        Me.cboObra.Name = "cboObra"
-        Me.cboObra.Size = New System.Drawing.Size(240, 22)
-        Me.lblObra.Location = New System.Drawing.Point(12, 340)
-        Me.lblObra.Name = "lblObra"
-        Me.lblObra.Size = New System.Drawing.Size(240, 22)
-        Me.lblObra.Text = "Obra"
-        Me.btnTransportista.Location = New System.Drawing.Point(272, 340)
-        Me.btnTransportista.Name = "btnTransportista"
-        Me.btnTransportista.Size = New System.Drawing.Size(240, 22)
-        Me.btnTransportista.Text = "Transportista"
-        Me.txtObs.Location = New System.Drawing.Point(532, 340)
-        Me.txtObs.Name = "txtObs"
-        Me.txtObs.Size = New System.Drawing.Size(240, 22)
-        Me.cboSucursal.Location = New System.Drawing.Point(12, 370)
-        Me.cboSucursal.Name = "cboSucursal"
-        Me.cboSucursal.Size = New System.Drawing.Size(240, 22)
-        Me.lblSucursal.Location = New System.Drawing.Point(272, 370)
-        Me.lblSucursal.Name = "lblSucursal"
-        Me.lblSucursal.Size = New System.Drawing.Size(240, 22)
-        Me.lblSucursal.Text = "Sucursal"
-        Me.lblAlmacenDestino.Location = New System.Drawing.Point(532, 370)
-        Me.lblAlmacenDestino.Name = "lblAlmacenDestino"
-        Me.lblAlmacenDestino.Size = New System.Drawing.Size(240, 22)
-        Me.lblAlmacenDestino.Text = "Almacen Destino"
-        Me.cboUsuarioReferencia.Location = New System.Drawing.Point(12, 400)
-        Me.cboUsuarioReferencia.Name = "cboUsuarioReferencia"
-        Me.cboUsuarioReferencia.Size = New System.Drawing.Size(240, 22)
-        Me.lblUsuarioReferencia.Location = New System.Drawing.Point(272, 400)
-        Me.lblUsuarioReferencia.Name = "lblUsuarioReferencia"
-        Me.lblUsuarioReferencia.Size = New System.Drawing.Size(240, 22)
-        Me.lblUsuarioReferencia.Text = "Usuario Referencia"
-        Me.cbAlmacen.Location = New System.Drawing.Point(532, 400)
+        Me.LabelControl1.Text = "Almacén"
+        Me.cbAlmacen.Location = New System.Drawing.Point(100, 40)
         Me.cbAlmacen.Name = "cbAlmacen"
-        Me.cbAlmacen.Size = New System.Drawing.Size(240, 22)
-        Me.cbMovimiento.Location = New System.Drawing.Point(12, 430)
+        Me.cbAlmacen.Size = New System.Drawing.Size(225, 22)
+        Me.LabelControl3.Location = New System.Drawing.Point(335, 43)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Text = "Movimiento"
+        Me.cbMovimiento.Location = New System.Drawing.Point(425, 40)
         Me.cbMovimiento.Name = "cbMovimiento"
-        Me.cbMovimiento.Size = New System.Drawing.Size(240, 22)
-        Me.cboUsuarioReferencia2.Location = New System.Drawing.Point(272, 430)
-        Me.cboUsuarioReferencia2.Name = "cboUsuarioReferencia2"
-        Me.cboUsuarioReferencia2.Size = New System.Drawing.Size(240, 22)
-        Me.lblUsuarioReferencia2.Location = New System.Drawing.Point(532, 430)
-        Me.lblUsuarioReferencia2.Name = "lblUsuarioReferencia2"
-        Me.lblUsuarioReferencia2.Size = New System.Drawing.Size(240, 22)
-        Me.lblUsuarioReferencia2.Text = "Usuario Referencia2"
-        Me.cboEstablecimientos.Location = New System.Drawing.Point(12, 460)
-        Me.cboEstablecimientos.Name = "cboEstablecimientos"
-        Me.cboEstablecimientos.Size = New System.Drawing.Size(240, 22)
-        Me.lblEstablecimientos.Location = New System.Drawing.Point(272, 460)
-        Me.lblEstablecimientos.Name = "lblEstablecimientos"
-        Me.lblEstablecimientos.Size = New System.Drawing.Size(240, 22)
-        Me.lblEstablecimientos.Text = "Establecimientos"
-        Me.deFechaTraslado.Location = New System.Drawing.Point(532, 460)
-        Me.deFechaTraslado.Name = "deFechaTraslado"
-        Me.deFechaTraslado.Size = New System.Drawing.Size(240, 22)
-        Me.lblFechaTraslado.Location = New System.Drawing.Point(12, 490)
-        Me.lblFechaTraslado.Name = "lblFechaTraslado"
-        Me.lblFechaTraslado.Size = New System.Drawing.Size(240, 22)
-        Me.lblFechaTraslado.Text = "Fecha Traslado"
-        Me.txtFolio.Location = New System.Drawing.Point(272, 490)
-        Me.txtFolio.Name = "txtFolio"
-        Me.txtFolio.Size = New System.Drawing.Size(240, 22)
-        Me.lblFolio.Location = New System.Drawing.Point(532, 490)
-        Me.lblFolio.Name = "lblFolio"
-        Me.lblFolio.Size = New System.Drawing.Size(240, 22)
-        Me.lblFolio.Text = "Folio"
-        Me.lblOT.Location = New System.Drawing.Point(12, 520)
-        Me.lblOT.Name = "lblOT"
-        Me.lblOT.Size = New System.Drawing.Size(240, 22)
-        Me.lblOT.Text = "OT"
-        Me.txtOT.Location = New System.Drawing.Point(272, 520)
-        Me.txtOT.Name = "txtOT"
-        Me.txtOT.Size = New System.Drawing.Size(240, 22)
-        Me.deFechaEmision.Location = New System.Drawing.Point(532, 520)
-        Me.deFechaEmision.Name = "deFechaEmision"
-        Me.deFechaEmision.Size = New System.Drawing.Size(240, 22)
-        Me.cbMoneda.Location = New System.Drawing.Point(12, 550)
-        Me.cbMoneda.Name = "cbMoneda"
-        Me.cbMoneda.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl22.Location = New System.Drawing.Point(272, 550)
-        Me.LabelControl22.Name = "LabelControl22"
-        Me.LabelControl22.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl22.Text = "Label Control22"
-        Me.txtTipoCambio.Location = New System.Drawing.Point(532, 550)
-        Me.txtTipoCambio.Name = "txtTipoCambio"
-        Me.txtTipoCambio.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl21.Location = New System.Drawing.Point(12, 580)
-        Me.LabelControl21.Name = "LabelControl21"
-        Me.LabelControl21.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl21.Text = "Label Control21"
-        Me.LabelControl7.Location = New System.Drawing.Point(272, 580)
+        Me.cbMovimiento.Size = New System.Drawing.Size(225, 22)
+        Me.LabelControl7.Location = New System.Drawing.Point(660, 43)
         Me.LabelControl7.Name = "LabelControl7"
-        Me.LabelControl7.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl7.Text = "Label Control7"
-        Me.cboAlmacenDestino.Location = New System.Drawing.Point(532, 580)
-        Me.cboAlmacenDestino.Name = "cboAlmacenDestino"
-        Me.cboAlmacenDestino.Size = New System.Drawing.Size(240, 22)
-        Me.GridControl1.Location = New System.Drawing.Point(12, 610)
+        Me.LabelControl7.Text = "Fecha"
+        Me.deFechaEmision.Location = New System.Drawing.Point(750, 40)
+        Me.deFechaEmision.Name = "deFechaEmision"
+        Me.deFechaEmision.Size = New System.Drawing.Size(225, 22)
+        Me.lblSerie.Location = New System.Drawing.Point(10, 69)
+        Me.lblSerie.Name = "lblSerie"
+        Me.lblSerie.Text = "Serie"
+        Me.cboSeries.Location = New System.Drawing.Point(100, 66)
+        Me.cboSeries.Name = "cboSeries"
+        Me.cboSeries.Size = New System.Drawing.Size(225, 22)
+        Me.LabelControl6.Location = New System.Drawing.Point(335, 69)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Text = "Número"
+        Me.txtNumero_documento.Location = New System.Drawing.Point(425, 66)
+        Me.txtNumero_documento.Name = "txtNumero_documento"
+        Me.txtNumero_documento.Size = New System.Drawing.Size(225, 22)
+        Me.lblFechaTraslado.Location = New System.Drawing.Point(660, 69)
+        Me.lblFechaTraslado.Name = "lblFechaTraslado"
+        Me.lblFechaTraslado.Text = "F. Traslado"
+        Me.deFechaTraslado.Location = New System.Drawing.Point(750, 66)
+        Me.deFechaTraslado.Name = "deFechaTraslado"
+        Me.deFechaTraslado.Size = New System.Drawing.Size(225, 22)
+        Me.LabelControl22.Location = New System.Drawing.Point(10, 95)
+        Me.LabelControl22.Name = "LabelControl22"
+        Me.LabelControl22.Text = "Moneda"
+        Me.cbMoneda.Location = New System.Drawing.Point(100, 92)
+        Me.cbMoneda.Name = "cbMoneda"
+        Me.cbMoneda.Size = New System.Drawing.Size(225, 22)
+        Me.LabelControl21.Location = New System.Drawing.Point(335, 95)
+        Me.LabelControl21.Name = "LabelControl21"
+        Me.LabelControl21.Text = "Tipo Cambio"
+        Me.txtTipoCambio.Location = New System.Drawing.Point(425, 92)
+        Me.txtTipoCambio.Name = "txtTipoCambio"
+        Me.txtTipoCambio.Size = New System.Drawing.Size(225, 22)
+        Me.lblFolio.Location = New System.Drawing.Point(660, 95)
+        Me.lblFolio.Name = "lblFolio"
+        Me.lblFolio.Text = "Folio"
+        Me.txtFolio.Location = New System.Drawing.Point(750, 92)
+        Me.txtFolio.Name = "txtFolio"
+        Me.txtFolio.Size = New System.Drawing.Size(225, 22)
+        Me.lblRazonSocial.Location = New System.Drawing.Point(10, 121)
+        Me.lblRazonSocial.Name = "lblRazonSocial"
+        Me.lblRazonSocial.Text = "Razón Social"
+        Me.rgTPersona.Location = New System.Drawing.Point(100, 118)
+        Me.rgTPersona.Name = "rgTPersona"
+        Me.rgTPersona.Size = New System.Drawing.Size(225, 22)
+        Me.busAuxiliar.Location = New System.Drawing.Point(425, 118)
+        Me.busAuxiliar.Name = "busAuxiliar"
+        Me.busAuxiliar.Size = New System.Drawing.Size(550, 22)
+        Me.lblTransportista.Location = New System.Drawing.Point(10, 147)
+        Me.lblTransportista.Name = "lblTransportista"
+        Me.lblTransportista.Text = "Transportista"
+        Me.lblDireccionEntrega.Location = New System.Drawing.Point(335, 147)
+        Me.lblDireccionEntrega.Name = "lblDireccionEntrega"
+        Me.lblDireccionEntrega.Text = "Dir. Entrega"
+        Me.busTransportista.Location = New System.Drawing.Point(100, 144)
+        Me.busTransportista.Name = "busTransportista"
+        Me.busTransportista.Size = New System.Drawing.Size(195, 22)
+        Me.btnTransportista.Location = New System.Drawing.Point(297, 144)
+        Me.btnTransportista.Name = "btnTransportista"
+        Me.btnTransportista.Size = New System.Drawing.Size(28, 22)
+        Me.btnTransportista.Text = "+"
+        Me.txtDireccionEntrega.Location = New System.Drawing.Point(425, 144)
+        Me.txtDireccionEntrega.Name = "txtDireccionEntrega"
+        Me.txtDireccionEntrega.Size = New System.Drawing.Size(550, 22)
+        Me.lblUsuarioReferencia.Location = New System.Drawing.Point(10, 173)
+        Me.lblUsuarioReferencia.Name = "lblUsuarioReferencia"
+        Me.lblUsuarioReferencia.Text = "Usuario Ref."
+        Me.cboUsuarioReferencia.Location = New System.Drawing.Point(100, 170)
+        Me.cboUsuarioReferencia.Name = "cboUsuarioReferencia"
+        Me.cboUsuarioReferencia.Size = New System.Drawing.Size(225, 22)
+        Me.lblUsuarioReferencia2.Location = New System.Drawing.Point(335, 173)
+        Me.lblUsuarioReferencia2.Name = "lblUsuarioReferencia2"
+        Me.lblUsuarioReferencia2.Text = "Usuario Ref. 2"
+        Me.cboUsuarioReferencia2.Location = New System.Drawing.Point(425, 170)
+        Me.cboUsuarioReferencia2.Name = "cboUsuarioReferencia2"
+        Me.cboUsuarioReferencia2.Size = New System.Drawing.Size(225, 22)
+        Me.lblOT.Location = New System.Drawing.Point(660, 173)
+        Me.lblOT.Name = "lblOT"
+        Me.lblOT.Text = "OT"
+        Me.txtOT.Location = New System.Drawing.Point(750, 170)
+        Me.txtOT.Name = "txtOT"
+        Me.txtOT.Size = New System.Drawing.Size(225, 22)
+        Me.gbDatosAdicionales.Location = New System.Drawing.Point(6, 194)
+        Me.gbDatosAdicionales.Name = "gbDatosAdicionales"
+        Me.gbDatosAdicionales.Size = New System.Drawing.Size(982, 72)
+        Me.gbDatosAdicionales.Text = "Datos Adicionales"
+        Me.gbReferencia.Location = New System.Drawing.Point(6, 268)
+        Me.gbReferencia.Name = "gbReferencia"
+        Me.gbReferencia.Size = New System.Drawing.Size(982, 46)
+        Me.gbReferencia.Text = "Documento de Referencia"
+        Me.LabelControl5.Location = New System.Drawing.Point(10, 321)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Text = "Observación"
+        Me.txtObs.Location = New System.Drawing.Point(100, 318)
+        Me.txtObs.Name = "txtObs"
+        Me.txtObs.Size = New System.Drawing.Size(875, 38)
+        Me.GridControl1.Location = New System.Drawing.Point(6, 362)
         Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.Size = New System.Drawing.Size(760, 300)
-        Me.GridSplitContainer1.Location = New System.Drawing.Point(12, 920)
-        Me.GridSplitContainer1.Name = "GridSplitContainer1"
-        Me.GridSplitContainer1.Size = New System.Drawing.Size(760, 300)
-        Me.Controls.Add(Me.GridControl1)
-        Me.Controls.Add(Me.cmdSalir)
-        Me.Controls.Add(Me.GroupBox3)
-        Me.Controls.Add(Me.lblDireccionEntrega)
-        Me.Controls.Add(Me.txtDireccionEntrega)
-        Me.Controls.Add(Me.txtNumero_documento)
+        Me.GridControl1.Size = New System.Drawing.Size(982, 238)
+        Me.cmdSalir.Location = New System.Drawing.Point(888, 608)
+        Me.cmdSalir.Name = "cmdSalir"
+        Me.cmdSalir.Size = New System.Drawing.Size(100, 24)
+        Me.cmdSalir.Text = "Salir"
+        Me.lblAlmacenDestino.Location = New System.Drawing.Point(4, 21)
+        Me.lblAlmacenDestino.Name = "lblAlmacenDestino"
+        Me.lblAlmacenDestino.Text = "Almacén Destino"
+        Me.cboAlmacenDestino.Location = New System.Drawing.Point(94, 18)
+        Me.cboAlmacenDestino.Name = "cboAlmacenDestino"
+        Me.cboAlmacenDestino.Size = New System.Drawing.Size(225, 22)
+        Me.lblSucursal.Location = New System.Drawing.Point(329, 21)
+        Me.lblSucursal.Name = "lblSucursal"
+        Me.lblSucursal.Text = "Sucursal"
+        Me.cboSucursal.Location = New System.Drawing.Point(419, 18)
+        Me.cboSucursal.Name = "cboSucursal"
+        Me.cboSucursal.Size = New System.Drawing.Size(225, 22)
+        Me.lblObra.Location = New System.Drawing.Point(654, 21)
+        Me.lblObra.Name = "lblObra"
+        Me.lblObra.Text = "Obra"
+        Me.cboObra.Location = New System.Drawing.Point(744, 18)
+        Me.cboObra.Name = "cboObra"
+        Me.cboObra.Size = New System.Drawing.Size(225, 22)
+        Me.lblVendedor.Location = New System.Drawing.Point(4, 47)
+        Me.lblVendedor.Name = "lblVendedor"
+        Me.lblVendedor.Text = "Vendedor"
+        Me.cboVendedor.Location = New System.Drawing.Point(94, 44)
+        Me.cboVendedor.Name = "cboVendedor"
+        Me.cboVendedor.Size = New System.Drawing.Size(225, 22)
+        Me.lblVarios.Location = New System.Drawing.Point(329, 47)
+        Me.lblVarios.Name = "lblVarios"
+        Me.lblVarios.Text = "Varios"
+        Me.cboGeneral.Location = New System.Drawing.Point(419, 44)
+        Me.cboGeneral.Name = "cboGeneral"
+        Me.cboGeneral.Size = New System.Drawing.Size(225, 22)
+        Me.lblEstablecimientos.Location = New System.Drawing.Point(654, 47)
+        Me.lblEstablecimientos.Name = "lblEstablecimientos"
+        Me.lblEstablecimientos.Text = "Establecimiento"
+        Me.cboEstablecimientos.Location = New System.Drawing.Point(744, 44)
+        Me.cboEstablecimientos.Name = "cboEstablecimientos"
+        Me.cboEstablecimientos.Size = New System.Drawing.Size(225, 22)
+        Me.lbDocumentoFactura.Location = New System.Drawing.Point(4, 21)
+        Me.lbDocumentoFactura.Name = "lbDocumentoFactura"
+        Me.lbDocumentoFactura.Text = "Documento"
+        Me.busDocumentoFactura.Location = New System.Drawing.Point(94, 18)
+        Me.busDocumentoFactura.Name = "busDocumentoFactura"
+        Me.busDocumentoFactura.Size = New System.Drawing.Size(225, 22)
+        Me.lbNumeroDocumentoFactura.Location = New System.Drawing.Point(329, 21)
+        Me.lbNumeroDocumentoFactura.Name = "lbNumeroDocumentoFactura"
+        Me.lbNumeroDocumentoFactura.Text = "Serie / Número"
+        Me.txtSerieDocumentoFactura.Location = New System.Drawing.Point(419, 18)
+        Me.txtSerieDocumentoFactura.Name = "txtSerieDocumentoFactura"
+        Me.txtSerieDocumentoFactura.Size = New System.Drawing.Size(60, 22)
+        Me.txtNumeroDocumentoFactura.Location = New System.Drawing.Point(484, 18)
+        Me.txtNumeroDocumentoFactura.Name = "txtNumeroDocumentoFactura"
+        Me.txtNumeroDocumentoFactura.Size = New System.Drawing.Size(160, 22)
+        Me.GridControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.cmdSalir.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gbDatosAdicionales.Controls.Add(Me.lblAlmacenDestino)
+        Me.gbDatosAdicionales.Controls.Add(Me.cboAlmacenDestino)
+        Me.gbDatosAdicionales.Controls.Add(Me.lblSucursal)
+        Me.gbDatosAdicionales.Controls.Add(Me.cboSucursal)
+        Me.gbDatosAdicionales.Controls.Add(Me.lblObra)
+        Me.gbDatosAdicionales.Controls.Add(Me.cboObra)
+        Me.gbDatosAdicionales.Controls.Add(Me.lblVendedor)
+        Me.gbDatosAdicionales.Controls.Add(Me.cboVendedor)
+        Me.gbDatosAdicionales.Controls.Add(Me.lblVarios)
+        Me.gbDatosAdicionales.Controls.Add(Me.cboGeneral)
+        Me.gbDatosAdicionales.Controls.Add(Me.lblEstablecimientos)
+        Me.gbDatosAdicionales.Controls.Add(Me.cboEstablecimientos)
+        Me.gbReferencia.Controls.Add(Me.lbDocumentoFactura)
+        Me.gbReferencia.Controls.Add(Me.busDocumentoFactura)
+        Me.gbReferencia.Controls.Add(Me.lbNumeroDocumentoFactura)
+        Me.gbReferencia.Controls.Add(Me.txtSerieDocumentoFactura)
+        Me.gbReferencia.Controls.Add(Me.txtNumeroDocumentoFactura)
+        Me.Controls.Add(Me.LabelControl1)
+        Me.Controls.Add(Me.cbAlmacen)
+        Me.Controls.Add(Me.LabelControl3)
+        Me.Controls.Add(Me.cbMovimiento)
+        Me.Controls.Add(Me.LabelControl7)
+        Me.Controls.Add(Me.deFechaEmision)
+        Me.Controls.Add(Me.lblSerie)
         Me.Controls.Add(Me.cboSeries)
         Me.Controls.Add(Me.LabelControl6)
-        Me.Controls.Add(Me.lblTransportista)
-        Me.Controls.Add(Me.lblSerie)
-        Me.Controls.Add(Me.busTransportista)
+        Me.Controls.Add(Me.txtNumero_documento)
+        Me.Controls.Add(Me.lblFechaTraslado)
+        Me.Controls.Add(Me.deFechaTraslado)
+        Me.Controls.Add(Me.LabelControl22)
+        Me.Controls.Add(Me.cbMoneda)
+        Me.Controls.Add(Me.LabelControl21)
+        Me.Controls.Add(Me.txtTipoCambio)
+        Me.Controls.Add(Me.lblFolio)
+        Me.Controls.Add(Me.txtFolio)
+        Me.Controls.Add(Me.lblRazonSocial)
         Me.Controls.Add(Me.rgTPersona)
         Me.Controls.Add(Me.busAuxiliar)
-        Me.Controls.Add(Me.lblRazonSocial)
-        Me.Controls.Add(Me.LabelControl1)
-        Me.Controls.Add(Me.LabelControl3)
-        Me.Controls.Add(Me.txtObsxxx)
-        Me.Controls.Add(Me.LabelControl5)
-        Me.Controls.Add(Me.gbDatosAdicionales)
-        Me.Controls.Add(Me.cboVendedor)
-        Me.Controls.Add(Me.lblVendedor)
-        Me.Controls.Add(Me.cboGeneral)
-        Me.Controls.Add(Me.lblVarios)
-        Me.Controls.Add(Me.gbReferencia)
-        Me.Controls.Add(Me.txtNumeroDocumentoFactura)
-        Me.Controls.Add(Me.txtSerieDocumentoFactura)
-        Me.Controls.Add(Me.busDocumentoFactura)
-        Me.Controls.Add(Me.lbDocumentoFactura)
-        Me.Controls.Add(Me.lbNumeroDocumentoFactura)
-        Me.Controls.Add(Me.cboObra)
-        Me.Controls.Add(Me.lblObra)
+        Me.Controls.Add(Me.lblTransportista)
+        Me.Controls.Add(Me.lblDireccionEntrega)
+        Me.Controls.Add(Me.busTransportista)
         Me.Controls.Add(Me.btnTransportista)
-        Me.Controls.Add(Me.txtObs)
-        Me.Controls.Add(Me.cboSucursal)
-        Me.Controls.Add(Me.lblSucursal)
-        Me.Controls.Add(Me.lblAlmacenDestino)
-        Me.Controls.Add(Me.cboUsuarioReferencia)
+        Me.Controls.Add(Me.txtDireccionEntrega)
         Me.Controls.Add(Me.lblUsuarioReferencia)
-        Me.Controls.Add(Me.cbAlmacen)
-        Me.Controls.Add(Me.cbMovimiento)
-        Me.Controls.Add(Me.cboUsuarioReferencia2)
+        Me.Controls.Add(Me.cboUsuarioReferencia)
         Me.Controls.Add(Me.lblUsuarioReferencia2)
-        Me.Controls.Add(Me.cboEstablecimientos)
-        Me.Controls.Add(Me.lblEstablecimientos)
-        Me.Controls.Add(Me.deFechaTraslado)
-        Me.Controls.Add(Me.lblFechaTraslado)
-        Me.Controls.Add(Me.txtFolio)
-        Me.Controls.Add(Me.lblFolio)
+        Me.Controls.Add(Me.cboUsuarioReferencia2)
         Me.Controls.Add(Me.lblOT)
         Me.Controls.Add(Me.txtOT)
-        Me.Controls.Add(Me.deFechaEmision)
-        Me.Controls.Add(Me.cbMoneda)
-        Me.Controls.Add(Me.LabelControl22)
-        Me.Controls.Add(Me.txtTipoCambio)
-        Me.Controls.Add(Me.LabelControl21)
-        Me.Controls.Add(Me.LabelControl7)
-        Me.Controls.Add(Me.GridSplitContainer1)
-        Me.Controls.Add(Me.cboAlmacenDestino)
+        Me.Controls.Add(Me.gbDatosAdicionales)
+        Me.Controls.Add(Me.gbReferencia)
+        Me.Controls.Add(Me.LabelControl5)
+        Me.Controls.Add(Me.txtObs)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.cmdSalir)
         Me.Controls.Add(Me.barDockControlTop)
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         Me.Controls.Add(Me.BarDockControl1)
         Me.Controls.Add(Me.BarDockControl2)
-        Me.ClientSize = New System.Drawing.Size(784, 1270)
+        Me.ClientSize = New System.Drawing.Size(994, 640)
         Me.Name = "ParteEditMovInternos"
-        Me.Text = "Parte Edit Mov Internos"
+        Me.Text = "Movimientos Internos"
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

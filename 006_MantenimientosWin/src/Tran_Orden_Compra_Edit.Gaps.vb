@@ -71,6 +71,8 @@ Partial Public Class Tran_Orden_Compra_Edit
                 ' New orders take the tax rate for the emission year and month. Edits reuse the
                 ' stored Porc_Impuesto.
                 Tasa_IGV(CDate(deFechaEmision.EditValue).Year, CDate(deFechaEmision.EditValue).Month)
+                ' The order keeps the day's dollar sale rate (Validar_Cabecera refuses an order without one).
+                BE.Tipo_Cambio = Tipo_Cambio_BL.Obtener_TC_Venta("02", deFechaEmision.EditValue)
                 btnImprimir.Enabled = False
                 cbMoneda.EditValue = "01"
                 deFechaEntrega.EditValue = Now

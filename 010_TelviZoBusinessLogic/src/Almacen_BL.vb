@@ -72,8 +72,10 @@ Public Class Almacen_BL
                            "GROUP BY d.codigo_producto, p.producto ORDER BY d.codigo_producto", "@a", Kardex_BL.Id(IdAlmacen))
     End Function
 
+    ''' <summary>Every project, ok ticked where the warehouse has it (the screen saves the ticked ones).</summary>
     Public Shared Function almacenesProyectos(ByVal IdAlmacen As Object) As DataTable
-        Return Datos.Tabla("SELECT x.idalmacen, x.idproyecto, p.proyecto FROM almacen_proyecto x LEFT JOIN proyecto p ON p.idproyecto = x.idproyecto WHERE x.idalmacen = @a",
+        Return Datos.Tabla("SELECT CAST(@a AS int) AS idalmacen, p.idproyecto, p.proyecto, EXISTS (SELECT 1 FROM almacen_proyecto x WHERE x.idalmacen = @a AND x.idproyecto = p.idproyecto) AS ok " &
+                           "FROM proyecto p WHERE p.codigo_estado = '01' OR p.idproyecto IN (SELECT x.idproyecto FROM almacen_proyecto x WHERE x.idalmacen = @a) ORDER BY p.proyecto",
                            "@a", Kardex_BL.Id(IdAlmacen))
     End Function
 

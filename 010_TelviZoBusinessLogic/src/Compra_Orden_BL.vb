@@ -19,7 +19,7 @@ Public Class Compra_Orden_BL
         "CASE WHEN a.codigo_moneda = '02' THEN a.importe_impuesto ELSE a.importe_impuesto / NULLIF(a.tipo_cambio, 0) END AS impuesto_dolares, " &
         "a.flag_aprobado, a.codigo_estado, e.estado, am.usuario, am.usuario AS idusuario, a.usuario_aprobador AS aprobador, a.usuario_aprobador_ppto, " &
         "a.flag_ppto, DATEDIFF(day, GETDATE(), a.fecha_entrega) AS dias_restantes, a.obs_atendido, a.obs_cerrado, a.obs_rechazado, " &
-        "a.flag_complementaria, a.nroordenorigen AS NroOrdenOrigen, a.flag_sin_interface, a.mes_gasto AS mes_ppto, a.flag_comparativo, a.observacion, " &
+        "a.flag_complementaria, a.nroordenorigen AS NroOrdenOrigen, a.flag_sin_interface, a.mes_gasto AS mes_ppto, COALESCE(a.flag_comparativo, 'N') AS flag_comparativo, a.observacion, " &
         "a.flag_predistribuida, a.local_exterior, a.idbandeja, a.importe_total, a.importe_impuesto, a.idempresa, " &
         "(SELECT MIN(al.almacen) FROM compras_orden_detalle x JOIN almacen al ON al.idalmacen = x.idalmacen WHERE x.idorden = a.idorden) AS almacen " &
         "FROM compras_orden_cabecera a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN persona p ON p.idpersona = a.idpersona " &
@@ -121,8 +121,9 @@ Public Class Compra_Orden_BL
             If BE.Codigo_documento Is Nothing Then BE.Codigo_documento = "013"
             If BE_ADJ IsNot Nothing Then BE.idadjuntar = BE_ADJ.IdAdjuntar
             BE.Numero_Orden = CInt(l.Escalar("SELECT COALESCE(MAX(numero_orden), 0) + 1 FROM compras_orden_cabecera WHERE codigo_documento = @d", "@d", BE.Codigo_documento))
-            BE.IdOrden = l.Insertar("INSERT INTO compras_orden_cabecera (" & Campos & ", numero_orden, codigo_documento, usuario_creador, idempresa, idauditoria) VALUES (" &
-                                    Valores & ", @Numero_Orden, @Codigo_documento, @usuario, @empresa, @IdAuditoria)",
+            Dim cols = Fijados(BE)
+            BE.IdOrden = l.Insertar("INSERT INTO compras_orden_cabecera (" & String.Join(", ", cols) & ", numero_orden, codigo_documento, usuario_creador, idempresa, idauditoria) VALUES (" &
+                                    String.Join(", ", cols.Select(Function(c) "@" & c)) & ", @Numero_Orden, @Codigo_documento, @usuario, @empresa, @IdAuditoria)",
                                     Datos.DeBE(BE, "@usuario", Datos.Usuario(), "@empresa", Datos.IdEmpresa()))
             GrabarDetalles(l, BE, TBDist)
             l.Confirmar()
@@ -135,8 +136,8 @@ Public Class Compra_Orden_BL
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "MODIFICACION")
             If BE_ADJ IsNot Nothing AndAlso BE_ADJ.IdAdjuntar > 0 Then BE.idadjuntar = BE_ADJ.IdAdjuntar
             Dim sets As New List(Of String)
-            For Each c In Campos.Split(","c)
-                sets.Add(c.Trim() & " = @" & c.Trim())
+            For Each c In Fijados(BE)
+                sets.Add(c & " = @" & c)
             Next
             If l.Ejecutar("UPDATE compras_orden_cabecera SET " & String.Join(", ", sets) & ", idauditoria = @IdAuditoria WHERE idorden = @IdOrden", Datos.DeBE(BE)) = 0 Then Return False
             If BE.Detalles IsNot Nothing Then
@@ -156,15 +157,16 @@ Public Class Compra_Orden_BL
         "idproyecto, mes_gasto, codigo_estado, flag_sin_interface, flag_comparativo, flag_complementaria, flag_predistribuida, porcentaje, idtipo_costeo_importacion, " &
         "idtipo_embarque, idadjuntar, referencia, solicitante"
 
-    Private Shared ReadOnly Property Valores As String
-        Get
-            Dim v As New List(Of String)
-            For Each c In Campos.Split(","c)
-                v.Add("@" & c.Trim())
-            Next
-            Return String.Join(", ", v)
-        End Get
-    End Property
+    ' The header columns whose field the entity sets: one left Nothing keeps the column's default or stored value
+    ' (the order's flags, which the trays read as 'S'/'N').
+    Private Shared Function Fijados(ByVal BE As Compra_Orden_BE) As List(Of String)
+        Dim p = Datos.DeBE(BE)
+        Dim nulos As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        For i = 0 To p.Length - 2 Step 2
+            If p(i + 1) Is Nothing Then nulos.Add(CStr(p(i)).Substring(1))
+        Next
+        Return Campos.Split(","c).Select(Function(c) c.Trim()).Where(Function(c) Not nulos.Contains(c)).ToList()
+    End Function
 
     Private Shared Sub GrabarDetalles(ByVal l As Datos.Lote, ByVal BE As Compra_Orden_BE, ByVal TBDist As DataTable)
         If BE.Detalles Is Nothing Then Return

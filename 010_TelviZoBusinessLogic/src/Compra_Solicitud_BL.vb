@@ -8,6 +8,8 @@ Public Class Compra_Solicitud_BL
     Private Const Lista As String = "SELECT a.idsolicitud, a.numero_solicitud, 'SC-' || CAST(a.numero_solicitud AS varchar(10)) AS documento, a.fecha_solicitud, a.fecha_entrega, " &
         "a.titulo_uso, at.descripcion AS area_trabajo, a.area_trabajo AS codigo_area_trabajo, pr.proyecto, a.idproyecto, a.idpersona, p.persona, a.codigo_moneda, m.moneda, a.tipo_cambio, " &
         "(SELECT SUM(x.cantidad_solicitada) FROM compras_solicitud_detalle x WHERE x.idsolicitud = a.idsolicitud) AS cantidad, " &
+        "(SELECT SUM(x.cantidad_solicitada) FROM compras_solicitud_detalle x WHERE x.idsolicitud = a.idsolicitud) AS cantidad_solicitada, " &
+        "(SELECT SUM(x.cantidad_proforma) FROM compras_solicitud_detalle x WHERE x.idsolicitud = a.idsolicitud) AS cantidad_proforma, " &
         "(SELECT SUM(x.cantidad_atendida) FROM compras_solicitud_detalle x WHERE x.idsolicitud = a.idsolicitud) AS cantidad_atendida, " &
         "(SELECT SUM(x.importe_total) FROM compras_solicitud_detalle x WHERE x.idsolicitud = a.idsolicitud) AS importe_total, " &
         "(SELECT SUM(x.importe_total) FROM compras_solicitud_detalle x WHERE x.idsolicitud = a.idsolicitud) * CASE WHEN a.codigo_moneda = '02' THEN a.tipo_cambio ELSE 1 END AS importe_soles, " &

@@ -19,7 +19,17 @@ Public Class Kardex_BL
     Friend Const Detalle As String = "SELECT d.idkardex, d.secuencia, d.codigo_producto, p.producto, d.codigo_unimed, d.codigo_unimed AS unidad_medida, d.cantidad, " &
         "d.precio_unitario, d.costo_movimiento, d.costo_movimientod, d.precio_venta, d.importe_total, d.idorden, d.idrequerimiento, d.idsolicitud, d.idpedido, " &
         "d.idseparacion, d.idkardex_referencia, d.idmaquinaria, d.partida, d.numero_lote, d.glosa_detalle, d.cantidad_facturada, d.cantidad_devuelta, d.codigo_estado, " &
-        "k.idalmacen, k.fecha, k.tipo_movimiento FROM detalle_kardex d INNER JOIN kardex k ON k.idkardex = d.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE 1 = 1"
+        "k.idalmacen, k.fecha, k.tipo_movimiento, p.codigo_barras, p.flag_inafecto, p.flag_no_kardex, p.codigo_caja, p.codigo_botella, " &
+        "CAST(NULL AS varchar(50)) AS codigo_producto_conversion, CAST(NULL AS varchar(50)) AS codigo_compra, CAST(NULL AS varchar(20)) AS cuenta_consumo, " &
+        "CAST(NULL AS varchar(20)) AS cuenta_costo, 0 AS iditem_frente, d.cantidad AS cajas, CAST(0 AS numeric(18,4)) AS botellas, " &
+        "CAST(0 AS numeric(18,4)) AS stock_cajas, CAST(0 AS numeric(18,4)) AS stock_botellas, " &
+        "(SELECT SUM(od.cantidad) FROM compras_orden_detalle od WHERE od.idorden = d.idorden AND od.codigo_producto = d.codigo_producto) AS cantidad_oc, " &
+        "CASE WHEN d.idorden > 0 THEN d.cantidad ELSE 0 END AS cantidad_atendida_orden_compra, " &
+        "(SELECT SUM(rd.cantidad) FROM requerimiento_kardex_detalle rd WHERE rd.idrequerimiento = d.idrequerimiento AND rd.codigo_producto = d.codigo_producto) AS cantidad_req, " &
+        "CASE WHEN d.idrequerimiento > 0 THEN d.cantidad ELSE 0 END AS cantidad_atendida_requerimiento, " &
+        "(SELECT SUM(CASE WHEN sk.tipo_movimiento = 'S' THEN -sd.cantidad ELSE sd.cantidad END) FROM kardex sk JOIN detalle_kardex sd ON sd.idkardex = sk.idkardex " &
+        "WHERE sk.codigo_estado <> '05' AND sd.codigo_producto = d.codigo_producto AND sk.idalmacen = k.idalmacen) AS stock_fecha " &
+        "FROM detalle_kardex d INNER JOIN kardex k ON k.idkardex = d.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE 1 = 1"
 
     Friend Shared Function Id(v As Object) As Integer
         If v Is Nothing OrElse IsDBNull(v) Then Return 0
@@ -130,7 +140,7 @@ Public Class Kardex_BL
     End Function
 
     ''' <summary>Saves the document; BEMovInverso, when given, is the opposite document of a transfer (the entry into the destination),
-    ''' saved with the same lines and linked to it; BE_Req, when given, gets the quantities served; EnvioMQ (an EnviarColaMQ of 008),
+    ''' saved with the same lines and linked to it; BE_Req, when given, gets the quantities served, and so do the purchase orders of the lines; EnvioMQ (an EnviarColaMQ of 008),
     ''' when given, sends the document to the queue. Returns the new idkardex (0 when nothing was saved).</summary>
     Public Shared Function Nuevo(ByVal BE As Kardex_BE, ByVal BEMovInverso As Kardex_BE, ByVal BEVou As Voucher_BE, ByVal BE_Req As Requerimiento_Kardex_BE, ByVal EnvioMQ As Object) As Integer
         Using l As New Datos.Lote()
@@ -144,6 +154,9 @@ Public Class Kardex_BL
                 BE.Idkardex_destino = BEMovInverso.IdKardex
             End If
             If BE_Req IsNot Nothing AndAlso BE_Req.IdRequerimiento > 0 Then Requerimiento_Kardex_BL.Atender(l, BE_Req.IdRequerimiento, BE)
+            For Each o In If(BE.Detalles, New List(Of Kardex_BE.DetalleBE)).Where(Function(d) d.IdOrden > 0).Select(Function(d) d.IdOrden).Distinct()
+                l.Ejecutar(AtencionOC, "@o", o)
+            Next
             If BEVou IsNot Nothing Then l.Ejecutar("UPDATE kardex SET flag_voucher = 'S' WHERE idkardex = @k", "@k", BE.IdKardex)
             l.Confirmar()
         End Using
@@ -345,9 +358,11 @@ Public Class Kardex_BL
 
     ''' <summary>Marks the lines of the purchase order's entries as served: each order line's cantidad_atendida is the quantity received.</summary>
     Public Shared Function actualizaAtencionOC(ByVal IdOrden As Object) As Boolean
-        Return Datos.Ejecutar("UPDATE compras_orden_detalle SET cantidad_atendida = COALESCE((SELECT SUM(d.cantidad) " & Movs & " AND k.tipo_movimiento = 'E' " &
-            "AND d.idorden = compras_orden_detalle.idorden AND d.codigo_producto = compras_orden_detalle.codigo_producto), 0) WHERE idorden = @o", "@o", Id(IdOrden)) >= 0
+        Return Datos.Ejecutar(AtencionOC, "@o", Id(IdOrden)) >= 0
     End Function
+
+    Private Const AtencionOC As String = "UPDATE compras_orden_detalle SET cantidad_atendida = COALESCE((SELECT SUM(d.cantidad) " & Movs & " AND k.tipo_movimiento = 'E' " &
+            "AND d.idorden = compras_orden_detalle.idorden AND d.codigo_producto = compras_orden_detalle.codigo_producto), 0) WHERE idorden = @o"
 
     ''' <summary>A consignment document: a document whose movement is a consignment.</summary>
     Public Shared Function NuevaConsignacion(ByVal BE As Kardex_BE) As Integer

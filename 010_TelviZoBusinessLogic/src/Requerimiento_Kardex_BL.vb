@@ -3,19 +3,19 @@
 ''' requester (flag_recepcionado), closed (10) or annulled (05).</summary>
 Public Class Requerimiento_Kardex_BL
 
-    Private Const Cabecera As String = "SELECT r.idrequerimiento, r.idalmacen, al.almacen, r.codigo_documento, r.numero_serie, r.numero_documento, " &
-        "CAST(r.numero_serie AS varchar(10)) || '-' || CAST(r.numero_documento AS varchar(20)) AS documento, r.fecha_requerimiento, r.fecha_entrega, r.idpersona, " &
-        "r.nombre_solicitante, r.centro_costo, r.area_trabajo, r.idproyecto, pr.proyecto, r.obs, r.tipo_persona, r.idproveedor, r.idpersona_cliente, r.idtipo_transferencia, " &
-        "r.flag_aprobado, r.obs_aprobado, r.flag_rechazado, r.obs_rechazado, r.flag_recepcionado, r.obs_recepcionado, r.obs_reenviado, r.idlocal_origen, r.idlocal_destino, " &
-        "r.idalmacen_origen, r.idalmacen_destino, r.idinterface, r.idtipo_reposicion, r.codigo_estado, e.estado, r.idauditoria, " &
-        "(SELECT SUM(d.cantidad) FROM requerimiento_kardex_detalle d WHERE d.idrequerimiento = r.idrequerimiento) AS cantidad, " &
-        "(SELECT SUM(d.cantidad_atendida) FROM requerimiento_kardex_detalle d WHERE d.idrequerimiento = r.idrequerimiento) AS cantidad_atendida " &
-        "FROM requerimiento_kardex r LEFT JOIN almacen al ON al.idalmacen = r.idalmacen LEFT JOIN proyecto pr ON pr.idproyecto = r.idproyecto " &
-        "LEFT JOIN estado e ON e.codigo_estado = r.codigo_estado WHERE 1 = 1"
+    Private Const Cabecera As String = "SELECT a.idrequerimiento, a.idalmacen, al.almacen, a.codigo_documento, a.numero_serie, a.numero_documento, " &
+        "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha_requerimiento, a.fecha_entrega, a.idpersona, " &
+        "a.nombre_solicitante, a.centro_costo, a.area_trabajo, a.idproyecto, pr.proyecto, a.obs, a.tipo_persona, a.idproveedor, a.idpersona_cliente, a.idtipo_transferencia, " &
+        "a.flag_aprobado, a.obs_aprobado, a.flag_rechazado, a.obs_rechazado, a.flag_recepcionado, a.obs_recepcionado, a.obs_reenviado, a.idlocal_origen, a.idlocal_destino, " &
+        "a.idalmacen_origen, a.idalmacen_destino, a.idinterface, a.idtipo_reposicion, a.codigo_estado, e.estado, a.idauditoria, " &
+        "(SELECT SUM(d.cantidad) FROM requerimiento_kardex_detalle d WHERE d.idrequerimiento = a.idrequerimiento) AS cantidad, " &
+        "(SELECT SUM(d.cantidad_atendida) FROM requerimiento_kardex_detalle d WHERE d.idrequerimiento = a.idrequerimiento) AS cantidad_atendida " &
+        "FROM requerimiento_kardex a LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN documento f ON f.codigo_documento = a.codigo_documento LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto " &
+        "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1"
 
-    ''' <summary>Requirements of the dates (MinValue: any) that meet the given SQL filter (alias r).</summary>
+    ''' <summary>Requirements of the dates (MinValue: any) that meet the given SQL filter (alias a; f its document).</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla(Cabecera & " AND r.fecha_requerimiento >= @d AND r.fecha_requerimiento < @h" & Datos.Filtro(Filtro) & " ORDER BY r.fecha_requerimiento DESC, r.idrequerimiento DESC",
+        Return Datos.Tabla(Cabecera & " AND a.fecha_requerimiento >= @d AND a.fecha_requerimiento < @h" & Datos.Filtro(Filtro) & " ORDER BY a.fecha_requerimiento DESC, a.idrequerimiento DESC",
                            "@d", Kardex_BL.Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Kardex_BL.Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
     End Function
 
@@ -29,7 +29,7 @@ Public Class Requerimiento_Kardex_BL
     End Function
 
     Public Shared Function Obtener_Cabecera(ByVal IdRequerimiento As Object) As Requerimiento_Kardex_BE
-        Dim dt = Datos.Tabla(Cabecera & " AND r.idrequerimiento = @id", "@id", Kardex_BL.Id(IdRequerimiento))
+        Dim dt = Datos.Tabla(Cabecera & " AND a.idrequerimiento = @id", "@id", Kardex_BL.Id(IdRequerimiento))
         If dt.Rows.Count = 0 Then Return Nothing
         Dim BE = Datos.Llenar(dt.Rows(0), New Requerimiento_Kardex_BE)
         BE.Detalles = Datos.Lista(Of Requerimiento_Kardex_BE.DetalleBE)("SELECT codigo_producto, cantidad, cantidad_atendida, partida, idmaquinaria FROM requerimiento_kardex_detalle " &

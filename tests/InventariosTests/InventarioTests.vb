@@ -62,7 +62,7 @@ Public Class InventarioTests
             .Detalles = New List(Of Requerimiento_Kardex_BE.DetalleBE)({New Requerimiento_Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = 4}})}
         Dim id = Requerimiento_Kardex_BL.Nuevo(BE)
         Assert.True(id > 0)
-        Dim fila = Requerimiento_Kardex_BL.Listar_Todos_Cabecera(DateTime.MinValue, DateTime.MinValue, "r.idrequerimiento = " & id).Rows(0)
+        Dim fila = Requerimiento_Kardex_BL.Listar_Todos_Cabecera(DateTime.MinValue, DateTime.MinValue, "a.idrequerimiento = " & id).Rows(0)
         Assert.Equal("03", fila("codigo_estado"))
         Assert.True(Requerimiento_Kardex_BL.Aprueba(id, fila("idauditoria"), "OK"))
         Dim req = Requerimiento_Kardex_BL.Obtener_Cabecera(id)
