@@ -156,7 +156,7 @@ namespace DevExpress.XtraGrid
                 if (sync > 0 || view == null || e.ColumnIndex >= columns.Count) return;
                 object old = view.GetRowCellValue(e.RowIndex, columns[e.ColumnIndex]);
                 if (Equals(e.Value, old) || (e.Value is string t && t == ColumnView.FormatValue(columns[e.ColumnIndex], old))) return;
-                view.EditCell(e.RowIndex, columns[e.ColumnIndex], e.Value);
+                Edit(e.RowIndex, columns[e.ColumnIndex], e.Value, true);
             };
             Table.CellBeginEdit += (s, e) =>
             {
@@ -172,7 +172,7 @@ namespace DevExpress.XtraGrid
                     if (Table.IsHandleCreated) Table.BeginInvoke((Action)(() => ShowEditor(row, col, item)));
                 }
             };
-            Table.Scroll += (s, e) => CloseEditor(true);
+            Table.Scroll += (s, e) => CloseEditor(true, true);
             Table.CurrentCellDirtyStateChanged += (s, e) =>
             {
                 if (Table.CurrentCell is DataGridViewCheckBoxCell) Table.CommitEdit(DataGridViewDataErrorContexts.Commit);
@@ -185,7 +185,7 @@ namespace DevExpress.XtraGrid
             Table.DataError += (s, e) => { e.ThrowException = false; };
             Table.CurrentCellChanged += (s, e) =>
             {
-                CloseEditor(true);
+                CloseEditor(true, true);
                 if (sync > 0 || view == null || Table.CurrentCell == null) return;
                 view.SetFocusFromDisplay(Table.CurrentCell.RowIndex);
             };
@@ -248,7 +248,7 @@ namespace DevExpress.XtraGrid
                 Table.MultiSelect = gv?.OptionsSelection.MultiSelect ?? false;
                 Table.ReadOnly = false;
                 Table.RowCount = 0;
-                Table.RowCount = v.RowCount;
+                Table.RowCount = v.RowCount + (v.ShowsNewItemRow ? 1 : 0);
                 Table.Invalidate();
                 string footer = gv?.FooterText();
                 Footer.Text = footer ?? "";
@@ -256,6 +256,15 @@ namespace DevExpress.XtraGrid
             }
             finally { sync--; }
             FocusRow(v, v.FocusedRowHandle);
+        }
+
+        /// <summary>A value entered in a row; one entered in the new-item row (the last) adds the row first, once the table's own event is over.</summary>
+        void Edit(int row, GridColumn c, object value, bool later = false)
+        {
+            if (row < view.RowCount) { view.EditCell(row, c, value); return; }
+            var v = view;
+            Action add = () => { if (v != view) return; v.AddNewRow(); v.EditCell(v.FocusedRowHandle, c, value); };
+            if (later && Table.IsHandleCreated) Table.BeginInvoke(add); else add();
         }
 
         static bool IsCheck(ColumnView v, GridColumn c) => (Nullable.GetUnderlyingType(v.GetColumnType(c)) ?? v.GetColumnType(c)) == typeof(bool);
@@ -305,7 +314,7 @@ namespace DevExpress.XtraGrid
         internal void PostEdit(ColumnView v)
         {
             if (v != view) return;
-            if (editor != null) view.EditCell(editorRow, editorColumn, editor.EditValue);
+            if (editor != null) Edit(editorRow, editorColumn, editor.EditValue);
             else if (Table.IsCurrentCellInEditMode) Table.CommitEdit(DataGridViewDataErrorContexts.Commit);
         }
 
@@ -323,25 +332,27 @@ namespace DevExpress.XtraGrid
             var r = Table.GetCellDisplayRectangle(column, row, false);
             r.Offset(Table.Location);
             ed.Dock = DockStyle.Fill;
-            editor = ed; editorRow = row; editorColumn = columns[column];
             ed.Leave += (s, e) => { if (Table.IsHandleCreated) Table.BeginInvoke((Action)(() => { if (editor == ed) CloseEditor(true); })); };
             ed.KeyDown += (s, e) =>
             {
                 if (e.KeyCode == Keys.Escape) CloseEditor(false);
                 else if (e.KeyCode == Keys.Enter) CloseEditor(true);
             };
-            EditorHost.Controls.Add(ed);
+            // Under Mono the first editor added makes the grid build its BindingContext, which moves the table's current cell.
+            sync++;
+            try { EditorHost.Controls.Add(ed); } finally { sync--; }
+            editor = ed; editorRow = row; editorColumn = columns[column];
             EditorHost.Bounds = r;
             EditorHost.Visible = true;
             ed.Focus();
         }
 
-        internal void CloseEditor(bool commit)
+        internal void CloseEditor(bool commit, bool later = false)
         {
             if (editor == null) return;
             var ed = editor;
             editor = null;
-            if (commit && !Equals(ed.EditValue, view.GetRowCellValue(editorRow, editorColumn))) view.EditCell(editorRow, editorColumn, ed.EditValue);
+            if (commit && !Equals(ed.EditValue, view.GetRowCellValue(editorRow, editorColumn))) Edit(editorRow, editorColumn, ed.EditValue, later);
             EditorHost.Visible = false;
             EditorHost.Controls.Remove(ed);
             ed.Dispose();

@@ -462,8 +462,15 @@ namespace DevExpress.XtraGrid.Views.Base
             }
         }
 
+        /// <summary>True when a GridView shows its new-item row: NewItemRowPosition set, the view editable, the list open to new rows.</summary>
+        internal bool ShowsNewItemRow =>
+            this is DevExpress.XtraGrid.Views.Grid.GridView gv && gv.OptionsView.NewItemRowPosition != DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.None
+            && list != null && OptionsBehaviorBase.Editable && !OptionsBehaviorBase.ReadOnly && OptionsBehaviorBase.AllowAddRows != DefaultBoolean.False
+            && (boundList?.AllowNew ?? !(list.IsFixedSize || list.IsReadOnly));
+
         internal void SetFocusFromDisplay(int rowHandle)
         {
+            if (rowHandle >= handles.Count) rowHandle = GridControl.NewItemRowHandle;
             if (rowHandle == focusedRowHandle) return;
             int prev = focusedRowHandle;
             focusedRowHandle = rowHandle;
