@@ -248,7 +248,7 @@ namespace DevExpress.XtraGrid
                 Table.MultiSelect = gv?.OptionsSelection.MultiSelect ?? false;
                 Table.ReadOnly = false;
                 Table.RowCount = 0;
-                Table.RowCount = v.RowCount + (v.ShowsNewItemRow ? 1 : 0);
+                if (Table.Columns.Count > 0) Table.RowCount = v.RowCount + (v.ShowsNewItemRow ? 1 : 0); // a table with no columns takes no rows
                 Table.Invalidate();
                 string footer = gv?.FooterText();
                 Footer.Text = footer ?? "";
