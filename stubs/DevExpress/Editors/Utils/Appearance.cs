@@ -81,8 +81,8 @@ namespace DevExpress.Utils
             if (FormatType == FormatType.None || string.IsNullOrEmpty(FormatString) || !(value is IFormattable f))
                 return Convert.ToString(value);
             string fs = FormatString;
-            if (fs.Contains("{")) return string.Format(Format, fs, value);
-            return f.ToString(fs, Format);
+            try { return fs.Contains("{") ? string.Format(Format, fs, value) : f.ToString(fs, Format); }
+            catch (FormatException) { return Convert.ToString(value); } // a format it can't read ("{dd/MM/yyyy}") shows the plain value
         }
     }
 }
