@@ -368,8 +368,10 @@ namespace DevExpress.XtraGrid
         }
     }
 
+    /// <summary>Shows its grid alone (Panel1); the second pane is for a split view, not shown.</summary>
     public class GridSplitContainer : SplitContainer
     {
+        public GridSplitContainer() { Panel2Collapsed = true; }
         public GridControl Grid { get; set; }
     }
 }
