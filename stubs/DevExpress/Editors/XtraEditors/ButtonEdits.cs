@@ -1,7 +1,8 @@
 // Stand-in for DevExpress.XtraEditors ButtonEdit and the popup editors built on it: LookUpEdit (rows of
 // Properties.DataSource by DisplayMember, EditValue = ValueMember), ComboBoxEdit, DateEdit, SpinEdit, TimeEdit,
 // PopupContainerEdit, CheckedComboBoxEdit, ColorEdit and HyperLinkEdit. Each shows its extra buttons as plain
-// buttons raising ButtonClick; the drop-down itself is the inner WinForms control's own.
+// buttons raising ButtonClick; the drop-down itself is the inner WinForms control's own, except DateEdit's month
+// calendar and PopupContainerEdit's control, shown in a ToolStripDropDown.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -46,8 +47,8 @@ namespace DevExpress.XtraEditors
             strip.Controls.Clear();
             foreach (var eb in Properties.Buttons)
             {
-                if (!eb.Visible || !ShowsButton(eb) || eb.IsDefaultButton && !(GetType() == typeof(ButtonEdit) || this is PopupContainerEdit || this is ColorEdit)) continue;
-                var bt = new Button { Text = eb.DisplayText, Image = eb.Image, Enabled = eb.Enabled, Tag = eb, Margin = Padding.Empty,
+                if (!eb.Visible || !ShowsButton(eb) || eb.IsDefaultButton && !(GetType() == typeof(ButtonEdit) || this is PopupContainerEdit || this is ColorEdit || this is DateEdit)) continue;
+                var bt = new SimpleButton { Text = eb.DisplayText, Image = eb.Image, Enabled = eb.Enabled, Tag = eb, Margin = Padding.Empty,
                     Width = eb.Width > 0 ? eb.Width : 22, Height = Math.Max(18, Height - 2), TabStop = false, FlatStyle = FlatStyle.System };
                 bt.Click += (s, e) => PerformClick((EditorButton)((Control)s).Tag);
                 strip.Controls.Add(bt);
@@ -122,6 +123,16 @@ namespace DevExpress.XtraEditors
         }
 
         protected virtual void BeforeDropDown() { }
+
+        /// <summary>Mono's ToolStripDropDown.Close keeps the keyboard on the closed drop-down; its Dismiss, as a click outside, hands it back.</summary>
+        static readonly System.Reflection.MethodInfo dismiss = typeof(ToolStrip).GetMethod("Dismiss",
+            System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic, null, new[] { typeof(ToolStripDropDownCloseReason) }, null);
+
+        protected static void CloseDrop(ToolStripDropDown drop)
+        {
+            if (dismiss != null) dismiss.Invoke(drop, new object[] { ToolStripDropDownCloseReason.CloseCalled });
+            else drop.Close(ToolStripDropDownCloseReason.CloseCalled);
+        }
     }
 
     public class ComboBoxEdit : PopupBaseEdit
@@ -286,30 +297,45 @@ namespace DevExpress.XtraEditors
         public new RepositoryItemLookUpEdit Properties => (RepositoryItemLookUpEdit)base.Properties;
     }
 
+    /// <summary>A date typed as text (taken on Enter or on leaving) or picked in a month calendar under the editor.</summary>
     public class DateEdit : PopupBaseEdit
     {
+        ToolStripDropDown drop;
+
         protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemDateEdit();
         public new RepositoryItemDateEdit Properties => (RepositoryItemDateEdit)base.Properties;
-        DateTimePicker Picker => (DateTimePicker)Inner;
 
         protected override Control CreateInnerControl()
         {
-            var p = new DateTimePicker { Format = DateTimePickerFormat.Short };
-            p.ValueChanged += (s, e) => { if (!Updating) Push(p.Value); };
-            p.CloseUp += (s, e) => { if (EditValue == null || EditValue is DBNull) Push(p.Value); RaiseClosed(); };
-            p.DropDown += (s, e) => RaisePopup();
-            p.KeyDown += (s, e) =>
+            var b = new TextBox();
+            b.KeyDown += (s, e) =>
             {
-                if ((e.KeyCode == Keys.Delete || e.KeyCode == Keys.Back) && Properties.AllowNullInput && !Properties.ReadOnly) { EditValue = null; e.Handled = true; }
+                if (e.KeyCode == Keys.Enter) Commit();
+                else if (e.KeyCode == Keys.Down && e.Alt || e.KeyCode == Keys.F4) { ShowPopup(); e.Handled = true; }
             };
-            return p;
+            return b;
+        }
+
+        protected override bool ShowsButton(EditorButton b) => true;
+
+        protected override void OnButtonClick(EditorButton button)
+        {
+            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown) { if (IsPopupOpen) ClosePopup(); else ShowPopup(); }
+        }
+
+        protected override void InnerLostFocus() { if (!IsPopupOpen) Commit(); }
+
+        /// <summary>The typed text becomes EditValue (an empty text clears it); text that is no date shows the value again.</summary>
+        void Commit()
+        {
+            if (Box == null || Properties.ReadOnly) { UpdateDisplay(); return; }
+            if (Box.Text.Trim().Length == 0) { if (EditValue != null && !(EditValue is DBNull)) EditValue = null; return; }
+            if (ParseText(Box.Text) is DateTime d) Push(d); else UpdateDisplay();
         }
 
         void Push(DateTime value)
         {
-            Syncing = true;
-            try { ChangeEditValue(WithTime ? value : value.Date); } finally { Syncing = false; }
-            ShowFormat(EditValue);
+            ChangeEditValue(WithTime ? value : value.Date);
         }
 
         bool WithTime => FormatString.IndexOfAny(new[] { 'H', 'h', 'm', 's', 'T', 'G', 'g', 'F', 'f' }) >= 0 && FormatString != "d";
@@ -324,43 +350,21 @@ namespace DevExpress.XtraEditors
             }
         }
 
-        void ShowFormat(object value)
-        {
-            var p = Picker;
-            if (value == null || value is DBNull) { p.Format = DateTimePickerFormat.Custom; p.CustomFormat = " "; return; }
-            string f = FormatString;
-            if (f == "d") p.Format = DateTimePickerFormat.Short;
-            else if (f == "D") p.Format = DateTimePickerFormat.Long;
-            else if (f == "t" || f == "T") p.Format = DateTimePickerFormat.Time;
-            else
-            {
-                if (f.Length == 1) f = CultureInfo.CurrentCulture.DateTimeFormat.GetAllDateTimePatterns(f[0]).FirstOrDefault() ?? "d";
-                p.Format = DateTimePickerFormat.Custom; p.CustomFormat = f;
-            }
-        }
-
         protected override void ShowValue(object value)
         {
-            var p = Picker;
-            ShowFormat(value);
-            if (value == null || value is DBNull) return;
-            DateTime d;
-            try { d = Convert.ToDateTime(value, CultureInfo.CurrentCulture); } catch (Exception) { return; }
-            if (d < p.MinDate) d = p.MinDate;
-            if (d > p.MaxDate) d = p.MaxDate;
-            p.Value = d;
-        }
-
-        protected override void ApplyProperties()
-        {
-            base.ApplyProperties();
-            Picker.Enabled = true;
+            if (Box == null) return;
+            string t = "";
+            if (value != null && !(value is DBNull))
+                try { t = Convert.ToDateTime(value, CultureInfo.CurrentCulture).ToString(FormatString, CultureInfo.CurrentCulture); }
+                catch (FormatException) { t = Convert.ToString(value, CultureInfo.CurrentCulture); }
+            if (Box.Text != t) Box.Text = t;
         }
 
         protected override object ParseText(string text)
         {
             if (string.IsNullOrWhiteSpace(text)) return null;
-            return DateTime.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.None, out DateTime d) ? (object)d : null;
+            return DateTime.TryParseExact(text.Trim(), FormatString, CultureInfo.CurrentCulture, DateTimeStyles.None, out DateTime d)
+                || DateTime.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.None, out d) ? (object)d : null;
         }
 
         public DateTime DateTime
@@ -369,7 +373,84 @@ namespace DevExpress.XtraEditors
             set => EditValue = value;
         }
 
-        public override void ShowPopup() { if (RaiseQueryPopUp()) Picker.Focus(); }
+        public override void ShowPopup()
+        {
+            if (IsPopupOpen || Properties.ReadOnly || !RaiseQueryPopUp() || IsPopupOpen) return;
+            var month = new MonthGrid(EditValue is DateTime d ? d : DateTime.Today) { Font = Font };
+            month.Picked += (s, e) => { Push(month.Value.Add(WithTime && EditValue is DateTime t ? t.TimeOfDay : TimeSpan.Zero)); ClosePopup(); };
+            drop = new ToolStripDropDown { Padding = Padding.Empty };
+            drop.Items.Add(new ToolStripControlHost(month) { AutoSize = false, Size = month.Size, Margin = Padding.Empty, Padding = Padding.Empty });
+            drop.Closed += (s, e) =>
+            {
+                var dd = drop; drop = null;
+                if (dd != null) BeginInvoke((Action)dd.Dispose);
+                RaiseClosed();
+                Box?.Focus();
+            };
+            RaisePopup();
+            drop.Show(this, new Point(0, Height));
+        }
+
+        public override void ClosePopup() { if (drop != null) CloseDrop(drop); }
+    }
+
+    /// <summary>One month of days to click (the drop-down of DateEdit): arrows change the month.</summary>
+    sealed class MonthGrid : Control
+    {
+        const int Cw = 30, Ch = 20, Top = 2 * Ch;
+        DateTime month;
+        internal DateTime Value { get; private set; }
+        internal event EventHandler Picked;
+
+        internal MonthGrid(DateTime value)
+        {
+            Value = value.Date;
+            month = new DateTime(value.Year, value.Month, 1);
+            Size = new Size(7 * Cw + 1, Top + 6 * Ch + 1);
+            BackColor = SystemColors.Window;
+            SetStyle(ControlStyles.OptimizedDoubleBuffer | ControlStyles.AllPaintingInWmPaint | ControlStyles.UserPaint, true);
+        }
+
+        DayOfWeek First => CultureInfo.CurrentCulture.DateTimeFormat.FirstDayOfWeek;
+        DateTime Start => month.AddDays(-(((int)month.DayOfWeek - (int)First + 7) % 7));
+
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            var g = e.Graphics;
+            var fmt = CultureInfo.CurrentCulture.DateTimeFormat;
+            var center = new StringFormat { Alignment = StringAlignment.Center, LineAlignment = StringAlignment.Center };
+            g.FillRectangle(SystemBrushes.ActiveCaption, 0, 0, Width, Ch);
+            g.DrawString("<", Font, SystemBrushes.ActiveCaptionText, new Rectangle(0, 0, Cw, Ch), center);
+            g.DrawString(">", Font, SystemBrushes.ActiveCaptionText, new Rectangle(6 * Cw, 0, Cw, Ch), center);
+            g.DrawString(month.ToString("MMMM yyyy", fmt), Font, SystemBrushes.ActiveCaptionText, new Rectangle(Cw, 0, 5 * Cw, Ch), center);
+            for (int i = 0; i < 7; i++)
+                g.DrawString(fmt.AbbreviatedDayNames[((int)First + i) % 7], Font, SystemBrushes.GrayText, new Rectangle(i * Cw, Ch, Cw, Ch), center);
+            for (int i = 0; i < 42; i++)
+            {
+                var day = Start.AddDays(i);
+                var r = new Rectangle(i % 7 * Cw, Top + i / 7 * Ch, Cw, Ch);
+                if (day == Value) g.FillRectangle(SystemBrushes.Highlight, r);
+                if (day == DateTime.Today) g.DrawRectangle(Pens.Red, r.X, r.Y, r.Width - 1, r.Height - 1);
+                g.DrawString(day.Day.ToString(CultureInfo.CurrentCulture), Font,
+                    day == Value ? SystemBrushes.HighlightText : day.Month == month.Month ? SystemBrushes.WindowText : SystemBrushes.GrayText, r, center);
+            }
+        }
+
+        protected override void OnMouseDown(MouseEventArgs e)
+        {
+            base.OnMouseDown(e);
+            if (e.Y < Ch)
+            {
+                if (e.X < Cw) month = month.AddMonths(-1);
+                else if (e.X >= 6 * Cw) month = month.AddMonths(1);
+                Invalidate();
+            }
+            else if (e.Y >= Top)
+            {
+                Value = Start.AddDays((e.Y - Top) / Ch * 7 + Math.Min(6, e.X / Cw));
+                Picked?.Invoke(this, EventArgs.Empty);
+            }
+        }
     }
 
     public class SpinEdit : ButtonEdit
@@ -565,16 +646,7 @@ namespace DevExpress.XtraEditors
 
         protected virtual void OnPopupClosed() { }
 
-        /// <summary>Mono's ToolStripDropDown.Close keeps the keyboard on the closed drop-down; its Dismiss, as a click outside, hands it back.</summary>
-        static readonly System.Reflection.MethodInfo dismiss = typeof(ToolStrip).GetMethod("Dismiss",
-            System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic, null, new[] { typeof(ToolStripDropDownCloseReason) }, null);
-
-        public override void ClosePopup()
-        {
-            if (drop == null) return;
-            if (dismiss != null) dismiss.Invoke(drop, new object[] { ToolStripDropDownCloseReason.CloseCalled });
-            else drop.Close(ToolStripDropDownCloseReason.CloseCalled);
-        }
+        public override void ClosePopup() { if (drop != null) CloseDrop(drop); }
 
     }
 

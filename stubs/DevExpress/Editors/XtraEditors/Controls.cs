@@ -93,6 +93,16 @@ namespace DevExpress.XtraEditors
         public object StyleController { get; set; }
         public bool AllowFocus { get => TabStop; set => TabStop = value; }
 
+        /// <summary>Mono's Button draws no caption whose line is taller than the room inside its border (8 px less than its
+        /// height): such a caption is drawn here, so captions show at the designers' sizes.</summary>
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            base.OnPaint(e);
+            if (string.IsNullOrEmpty(Text) || TextRenderer.MeasureText(Text, Font).Height <= ClientSize.Height - 8) return;
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, Enabled ? ForeColor : SystemColors.GrayText,
+                TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter | TextFormatFlags.SingleLine | TextFormatFlags.NoPadding);
+        }
+
         void ApplyImageLocation()
         {
             switch (imageLocation)
