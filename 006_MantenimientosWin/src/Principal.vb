@@ -1,5 +1,6 @@
 Imports System.Configuration
 Imports System.Reflection
+Imports System.Threading
 Imports DevExpress.XtraEditors
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
@@ -17,7 +18,16 @@ Public Module Arranque
         General.CredencialSistema = [Enum].Parse(GetType(General.eCredencial), ConfigurationManager.AppSettings("CredencialSistema"))
         General.TB_Estados = Estado_BL.Listar_Todos()
         General.TB_Acceso = UsuarioBL.Listar_Accesos(ConfigurationManager.AppSettings("usuario_id"))
+        AddHandler Application.ThreadException, AddressOf MostrarError
         Application.Run(New Principal)
+    End Sub
+
+    ''' <summary>
+    ''' An exception that a screen's handler lets through: the user sees its message and the program goes on,
+    ''' as .NET Framework's own dialog lets him (Mono would end the program).
+    ''' </summary>
+    Public Sub MostrarError(sender As Object, e As ThreadExceptionEventArgs)
+        XtraMessageBox.Show(e.Exception.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 End Module
 
@@ -33,19 +43,38 @@ Public Class Principal
     Public Sub New()
         Text = "TelviZo ERP"
         IsMdiContainer = True
-        Size = New Size(1200, 800)
+        ' The whole screen: with no window manager (Xvfb) Maximized alone leaves the window at its size.
+        StartPosition = FormStartPosition.Manual
+        Bounds = Screen.PrimaryScreen.WorkingArea
         WindowState = FormWindowState.Maximized
         MainMenuStrip = MenuPrincipal
+        ' The modules that don't fit the window's width go on further rows of the bar.
+        MenuPrincipal.LayoutStyle = ToolStripLayoutStyle.Flow
         Controls.Add(MenuPrincipal)
         Dim opciones As List(Of Menu_BE) = Menu_BL.Listar()
         For Each modulo As Menu_BE In opciones.Where(Function(m) m.IdPadre = 0)
             Dim item As New ToolStripMenuItem(modulo.Menu)
-            For Each opcion As Menu_BE In opciones.Where(Function(m) m.IdPadre = modulo.IdMenu)
-                Dim hijo As New ToolStripMenuItem(opcion.Menu) With {.Tag = opcion}
-                AddHandler hijo.Click, Sub(s, e) Abrir(CType(CType(s, ToolStripMenuItem).Tag, Menu_BE))
-                item.DropDownItems.Add(hijo)
-            Next
+            Agregar(item, opciones.Where(Function(m) m.IdPadre = modulo.IdMenu).ToList())
             MenuPrincipal.Items.Add(item)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Adds a module's screens to its drop-down. A drop-down doesn't scroll under Mono, so the rows beyond the
+    ''' screen's height go into a last entry "Más ..." that opens the rest beside it.
+    ''' </summary>
+    Private Sub Agregar(item As ToolStripMenuItem, opciones As List(Of Menu_BE))
+        For Each opcion As Menu_BE In opciones
+            Dim hijo As New ToolStripMenuItem(opcion.Menu) With {.Tag = opcion}
+            AddHandler hijo.Click, Sub(s, e) Abrir(CType(CType(s, ToolStripMenuItem).Tag, Menu_BE))
+            item.DropDownItems.Add(hijo)
+            ' Six rows are kept for the window's title and the bar's rows.
+            If (item.DropDownItems.Count + 6) * hijo.GetPreferredSize(Size.Empty).Height > Screen.PrimaryScreen.WorkingArea.Height AndAlso opcion IsNot opciones.Last() Then
+                Dim mas As New ToolStripMenuItem("Más ...")
+                Agregar(mas, opciones.Skip(item.DropDownItems.Count).ToList())
+                item.DropDownItems.Add(mas)
+                Exit For
+            End If
         Next
     End Sub
 

@@ -1,3 +1,5 @@
+Imports System.Drawing
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
 Imports TelviZo.BusinessEntities
@@ -17,12 +19,81 @@ Public Class MenuPrincipalTests
             Assert.Equal(modulos, principal.MenuPrincipal.Items.Cast(Of ToolStripMenuItem).Select(Function(i) i.Text).ToList())
             principal.Show()
             For Each formulario In {"Clientes", "Tran_Orden_Compra", "AnalisisVentas"}
-                Dim pantalla As Form = principal.Abrir(filas.Single(Function(m) m.Formulario = formulario))
+                Dim pantalla As Form = principal.Abrir(filas.First(Function(m) m.Formulario = formulario))
                 Assert.Equal(formulario, pantalla.GetType().Name)
                 Assert.Same(principal, pantalla.MdiParent)
                 Assert.Contains(pantalla, principal.MdiChildren)
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub CadaFilaDelMenuSeAlcanzaEnLaPantalla()
+        Dim filas As List(Of Menu_BE) = Menu_BL.Listar()
+        Dim pantalla As Rectangle = Screen.PrimaryScreen.Bounds
+        Dim alcanzadas As New List(Of Menu_BE)
+        Using principal As New Principal
+            principal.Show()
+            Application.DoEvents()
+            Assert.True(pantalla.Contains(principal.RectangleToScreen(principal.MenuPrincipal.Bounds)))
+            For Each modulo As ToolStripMenuItem In principal.MenuPrincipal.Items
+                Assert.True(principal.MenuPrincipal.ClientRectangle.Contains(modulo.Bounds) AndAlso modulo.Placement = ToolStripItemPlacement.Main, modulo.Text)
+                Desplegar(modulo, pantalla, alcanzadas)
+            Next
+        End Using
+        Assert.Equal(filas.Where(Function(m) m.IdPadre <> 0).Select(Function(m) m.IdMenu).OrderBy(Function(i) i), alcanzadas.Select(Function(m) m.IdMenu).OrderBy(Function(i) i))
+    End Sub
+
+    ''' <summary>Opens the item's drop-down, which must lie on the screen, and gathers its rows and those of its "Más ..." entries.</summary>
+    Private Sub Desplegar(item As ToolStripMenuItem, pantalla As Rectangle, alcanzadas As List(Of Menu_BE))
+        item.ShowDropDown()
+        Application.DoEvents()
+        Assert.True(pantalla.Contains(item.DropDown.Bounds), item.Text & " " & item.DropDown.Bounds.ToString())
+        For Each hijo As ToolStripMenuItem In item.DropDownItems
+            If hijo.Tag Is Nothing Then Desplegar(hijo, pantalla, alcanzadas) Else alcanzadas.Add(CType(hijo.Tag, Menu_BE))
+        Next
+        item.HideDropDown()
+    End Sub
+
+    <Fact>
+    Public Sub UnErrorQueUnaPantallaDejaPasarSeMuestraYElProgramaSigue()
+        Dim pasos As New List(Of String)
+        Dim reloj As New Timer With {.Interval = 300}
+        AddHandler reloj.Tick,
+            Sub()
+                Dim principal = Application.OpenForms.OfType(Of Principal).Single()
+                Dim aviso = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not TypeOf f Is Principal)
+                Select Case pasos.Count
+                    Case 0
+                        ' A screen whose handler throws while the window's messages are dispatched.
+                        pasos.Add("error")
+                        Dim falla As New Panel With {.Dock = DockStyle.Fill}
+                        AddHandler falla.Paint, Sub() Throw New InvalidOperationException("Falla de prueba")
+                        principal.Controls.Add(falla)
+                    Case 1
+                        pasos.Add(If(aviso Is Nothing, "sin aviso", Textos(aviso)))
+                        For Each falla In principal.Controls.OfType(Of Panel).ToList()
+                            principal.Controls.Remove(falla)
+                        Next
+                        aviso?.Close()
+                    Case Else
+                        reloj.Stop()
+                        pasos.Add(If(principal.IsDisposed, "cerrado", "sigue"))
+                        principal.Close()
+                End Select
+            End Sub
+        reloj.Start()
+        Arranque.Main()
+        reloj.Dispose()
+        Assert.Equal(3, pasos.Count)
+        Assert.Contains("Error Falla de prueba", pasos(1))
+        Assert.Equal("sigue", pasos(2))
+    End Sub
+
+    ''' <summary>The message box's texts: its title and the strings it holds (it paints its message).</summary>
+    Private Function Textos(aviso As Form) As String
+        Return aviso.Text & " " & String.Join(" ", aviso.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).
+                                                   Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) c.GetValue(aviso)))
+    End Function
 
 End Class
