@@ -174,7 +174,6 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (169, 'Tendencia de Precios', 127, 'TendenciaPrecios', 42, 22),
 (170, 'Tipo Embarque', 127, 'TipoEmbarque', 43, 22),
 (171, 'Inventarios', 0, NULL, 5, 28),
-(172, 'Ajuste', 171, 'Ajuste_Edit', 1, 28),
 (173, 'Almacenes', 171, 'Man_Almacen', 2, 28),
 (174, 'Almacenes - Privilegios', 171, 'PrivilegiosAlmacen', 3, 28),
 (175, 'Analisis Stock', 171, 'AnalisisStockTalratro', 4, 28),
@@ -238,6 +237,7 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (233, 'KardexAlmacen', 171, 'KardexAlmacen', 62, 28),
 (234, 'PartesAlmacen', 171, 'PartesAlmacen', 63, 28),
 (235, 'StockFecha', 171, 'StockFecha', 64, 28),
+(432, 'Productos', 171, 'Man_Producto', 65, 28),
 (236, 'Reposición y Transferencias', 0, NULL, 6, 28),
 (237, 'Análisis de TRF', 236, 'analisisTRF', 1, 28),
 (238, 'Análisis Tienda Línea', 236, 'Man_ParametroTiendaLinea', 2, 28),
@@ -313,7 +313,6 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (308, 'Retenciones', 287, 'Retenciones', 21, 23),
 (309, 'Terceros', 287, 'Man_Tercero', 22, 23),
 (310, 'Transferencias', 287, 'Tran_Transferencia_Banco', 23, 23),
-(311, 'Rpt_Documentos_Fondo_Garantia', 287, 'Rpt_Documentos_Fondo_Garantia', 24, 23),
 (312, 'Contabilidad', 0, NULL, 9, 27),
 (313, 'AnalsisPPTO', 312, 'AnalisisPPTO', 1, 27),
 (314, 'Asientos', 312, 'Tran_Voucher', 2, 27),
@@ -434,3 +433,13 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (429, 'ImportarGoogleDrive', 425, 'ImportarGoogleDrive', 4, 20),
 (430, 'Periodo', 425, 'Periodo', 5, 20),
 (431, 'Plantilla_bandeja', 425, 'Plantilla_bandeja', 6, 20);
+
+-- The lists from which the menu lets the user choose the record a screen works on (Principal.Elegir): kinds of
+-- search whose columns are named as the screen's properties they set. 9501: the physical counts (InventarioEdit),
+-- 9502: the documents with a balance to collect (Tran_Cuentas_x_Cobrar_DetalleDoc), 9503: the sales a credit note
+-- is made for (VentaRapidaNuevaNCLocal, VentaRapidaNuevaNCRemoto).
+INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
+(9501, 'id_registro', 'glosa', 'Tomas de Inventario', 'SELECT t.codigo_inventario AS id_registro, t.fecha, t.codigo_almacen, al.almacen, t.glosa FROM toma_inventario t LEFT JOIN almacen al ON CAST(al.idalmacen AS varchar(20)) = t.codigo_almacen WHERE t.codigo_estado <> ''05'''),
+(9502, 'codigo_movimiento_caja', 'documento', 'Documentos por cobrar', 'SELECT c.idtransaccion AS codigo_movimiento_caja, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.importe_total - c.importe_acuenta AS pendiente FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.importe_acuenta < c.importe_total AND c.codigo_documento NOT IN (''003'', ''069'')'),
+(9503, 'idtransaccion', 'documento', 'Ventas', 'SELECT c.idtransaccion, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.codigo_documento, c.numero_serie, c.numero_documento, c.flag_docmanual, c.tipo_cambio AS tipocambio FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.codigo_documento NOT IN (''003'', ''069'')')
+ON CONFLICT (idbusqueda) DO NOTHING;

@@ -91,11 +91,100 @@ Public Class Principal
         End If
         Dim instancia As MethodInfo = tipo.GetMethod("Instance", BindingFlags.Public Or BindingFlags.Static, Nothing, Type.EmptyTypes, Nothing)
         Dim pantalla As Form = If(instancia Is Nothing, Activator.CreateInstance(tipo), instancia.Invoke(Nothing, Nothing))
-        Dim modulo As PropertyInfo = tipo.GetProperty("Idmodulo")
+        Dim modulo As PropertyInfo = tipo.GetProperty("Idmodulo", BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
         If modulo IsNot Nothing AndAlso modulo.CanWrite Then
             modulo.SetValue(pantalla, If(modulo.PropertyType.IsEnum, [Enum].ToObject(modulo.PropertyType, opcion.IdModulo), CInt(opcion.IdModulo)))
         End If
+        If Not Preparar(pantalla) Then
+            pantalla.Dispose()
+            Return Nothing
+        End If
         Abrir_Formulario.LlamarForm(pantalla, Me, False, Nothing)
         Return pantalla
+    End Function
+
+    ''' <summary>
+    ''' Gives a screen that no other screen opens what its callers would set before showing it: a new record
+    ''' where it edits one, the tables the sale screens are handed, the sale, document or count it works on
+    ''' (chosen from a list). False when the user closes the list without a choice.
+    ''' </summary>
+    Private Function Preparar(pantalla As Object) As Boolean
+        Select Case pantalla.GetType().Name
+            Case "TipoCambioEdit"
+                pantalla.Nuevo = True
+            Case "CambioDineroEdit", "VendedorEdit"
+                pantalla.Id_Registro = 0
+            Case "CriteriosExteriorAdd"
+                pantalla.filtro = "1 = 1"
+            Case "Man_Centro_Costo_Contable_Edit"
+                pantalla.IdPlanContable = Plan_Contable_BL.traerIDPlanContablePorEmpresaPorAnio()
+                pantalla.Anio = Now.Year
+            Case "VentaTortevexDet"
+                pantalla.fecha = Now.ToShortDateString()
+                pantalla.idsucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))
+            Case "VentaRapidaRetail", "VentaRapidaRetailEC"
+                pantalla.TBValesAutomaticos = New ValeAutomatico_BL().ValesAutomaticosVigentes(CInt(ConfigurationManager.AppSettings("idsucursal")))
+                pantalla.TBValesXAplicar = New DataTable
+                pantalla.TBTarjeta = New FormaPagoComercial_BL().Listar_Todos_Tarjetas_Credito()
+                pantalla.BEParametrosPuntos = New ParametrosPuntos_BL().traerParametros()
+                If TypeOf pantalla Is VentaRapidaRetail Then
+                    pantalla.TBValesXAplicarCategoria = New DataTable
+                    pantalla.TBValesXAplicarTemporada = New DataTable
+                End If
+            Case "InventarioEdit"
+                Return Elegir(pantalla, Busqueda.TomasInventario, True)
+            Case "Tran_Cuentas_x_Cobrar_DetalleDoc"
+                Return Elegir(pantalla, Busqueda.DocumentosPorCobrar, False)
+            Case "VentaRapidaNuevaNCLocal", "VentaRapidaNuevaNCRemoto"
+                Return Elegir(pantalla, Busqueda.Ventas, False)
+        End Select
+        Return True
+    End Function
+
+    ''' <summary>The lists of Elegir: kinds of search (busqueda_nuevo, db/95_menu.sql) whose columns are named as the properties they set.</summary>
+    Private Enum Busqueda
+        TomasInventario = 9501
+        DocumentosPorCobrar = 9502
+        Ventas = 9503
+    End Enum
+
+    ''' <summary>
+    ''' Lists the rows of the kind of search for the user to choose the record the screen works on (Aceptar or a
+    ''' double click), or a new one (Nuevo, where the screen makes them). The chosen row's columns set the
+    ''' screen's properties of the same name. False when the list is closed without a choice.
+    ''' </summary>
+    Private Function Elegir(pantalla As Form, tipo As Busqueda, nuevo As Boolean) As Boolean
+        Dim elegida As DataRow = Nothing
+        Using lista As New XtraForm With {.Text = pantalla.Text, .Size = New Size(900, 500), .StartPosition = FormStartPosition.CenterParent}
+            Dim grilla As New DevExpress.XtraGrid.GridControl With {.Dock = DockStyle.Fill}
+            Dim vista As New DevExpress.XtraGrid.Views.Grid.GridView(grilla)
+            vista.OptionsBehavior.Editable = False
+            grilla.DataSource = Busqueda_Nuevo_BL.Listar("", "", tipo, False, True)
+            vista.BestFitColumns()
+            Dim botones As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .AutoSize = True, .FlowDirection = FlowDirection.RightToLeft}
+            Dim aceptar As New SimpleButton With {.Text = "Aceptar"}
+            AddHandler aceptar.Click, Sub()
+                                          elegida = vista.GetFocusedDataRow()
+                                          If elegida IsNot Nothing Then lista.DialogResult = DialogResult.OK
+                                      End Sub
+            AddHandler vista.DoubleClick, Sub() aceptar.PerformClick()
+            botones.Controls.Add(aceptar)
+            If nuevo Then
+                Dim boton As New SimpleButton With {.Text = "Nuevo", .DialogResult = DialogResult.OK}
+                botones.Controls.Add(boton)
+            End If
+            lista.Controls.Add(grilla)
+            lista.Controls.Add(botones)
+            If lista.ShowDialog(Me) <> DialogResult.OK Then Return False
+        End Using
+        If elegida IsNot Nothing Then
+            For Each columna As DataColumn In elegida.Table.Columns
+                Dim propiedad As PropertyInfo = pantalla.GetType().GetProperty(columna.ColumnName, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
+                If propiedad IsNot Nothing AndAlso propiedad.CanWrite AndAlso Not IsDBNull(elegida(columna)) Then
+                    propiedad.SetValue(pantalla, Convert.ChangeType(elegida(columna), propiedad.PropertyType))
+                End If
+            Next
+        End If
+        Return True
     End Function
 End Class
