@@ -28,6 +28,20 @@ Public Class MenuPrincipalTests
     End Sub
 
     <Fact>
+    Public Sub UnaFilaDaALaPantallaLoQueSuLlamadorLeDaria()
+        Dim filas As List(Of Menu_BE) = Menu_BL.Listar()
+        Using principal As New Principal
+            principal.Show()
+            Dim cambio As TipoCambioEdit = principal.Abrir(filas.First(Function(m) m.Formulario = "TipoCambioEdit"))
+            Assert.True(cambio.Nuevo)
+            Dim vendedor As Form = principal.Abrir(filas.First(Function(m) m.Formulario = "VendedorEdit"))
+            ' Its zones are loaded: the list a new salesperson's zone is chosen from.
+            Dim zona As Object = vendedor.Controls.Find("cbZona", True).Single()
+            Assert.NotNull(zona.Properties.DataSource)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CadaFilaDelMenuSeAlcanzaEnLaPantalla()
         Dim filas As List(Of Menu_BE) = Menu_BL.Listar()
         Dim pantalla As Rectangle = Screen.PrimaryScreen.Bounds
