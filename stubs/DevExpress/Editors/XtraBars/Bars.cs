@@ -503,14 +503,20 @@ namespace DevExpress.XtraBars
     {
         readonly BarManager manager;
         internal BarDockControls(BarManager manager) { this.manager = manager; }
-        protected override void InsertItem(int index, BarDockControl item) { base.InsertItem(index, item); item.Manager = manager; }
+        protected override void InsertItem(int index, BarDockControl item)
+        {
+            base.InsertItem(index, item);
+            item.Manager = manager;
+            // Designers add the top, bottom, left and right dock controls in that order, some without setting Dock.
+            if (item.Dock == DockStyle.None && index < 4) item.Dock = new[] { DockStyle.Top, DockStyle.Bottom, DockStyle.Left, DockStyle.Right }[index];
+        }
     }
 
     /// <summary>The strip along one side of the form holding the bars docked there.</summary>
     public class BarDockControl : Panel
     {
         BarManager manager;
-        public BarDockControl() { Height = 0; }
+        public BarDockControl() { Size = Size.Empty; }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public BarManager Manager { get => manager; set { manager = value; if (value != null && !value.DockControls.Contains(this)) value.DockControls.Add(this); } }
 
@@ -637,8 +643,28 @@ namespace DevExpress.XtraBars
                 total += side == BarDockStyle.Left || side == BarDockStyle.Right ? ts.PreferredSize.Width : ts.PreferredSize.Height;
             }
             if (side == BarDockStyle.Left || side == BarDockStyle.Right) dock.Width = Math.Max(dock.Width, total);
-            else dock.Height = Math.Max(dock.Height, total);
+            else
+            {
+                dock.Height = Math.Max(dock.Height, total);
+                dock.Resize += (s, e) => Wrap(dock);
+                Wrap(dock);
+            }
             dock.ResumeLayout();
+        }
+
+        /// <summary>A bar whose items don't fit the form's width shows them on more rows instead of in its overflow.</summary>
+        static void Wrap(BarDockControl dock)
+        {
+            if (dock.Width <= 0) return;
+            int height = 0;
+            foreach (var ts in dock.Controls.OfType<ToolStrip>())
+            {
+                int need = ts.Padding.Horizontal + ts.Items.Cast<ToolStripItem>().Where(i => i.Available).Sum(i => i.GetPreferredSize(Size.Empty).Width + i.Margin.Horizontal);
+                var style = need > dock.Width ? ToolStripLayoutStyle.Flow : ToolStripLayoutStyle.HorizontalStackWithOverflow;
+                if (ts.LayoutStyle != style) ts.LayoutStyle = style;
+                if (ts.Visible) height += style == ToolStripLayoutStyle.Flow ? ts.GetPreferredSize(new Size(dock.Width, 0)).Height : ts.PreferredSize.Height;
+            }
+            if (height > 0 && dock.Height != height) dock.Height = height;
         }
 
         public void BeginInit() { }
