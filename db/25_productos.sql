@@ -126,4 +126,9 @@ INSERT INTO mb_demo.producto (codigo_producto, producto, nombre_producto, abrevi
      'ROPA', 'PANTALONES', 'JEANS', 'CLASICO', 'TELVIZO', 'UNIDAD', 'VERANO', 'BASICA', 'NEGRO', '32', 'NACIONAL', 89.90),
     ('2000100001', 'ZAPATILLA URBANA', 'ZAPATILLA URBANA', 'ZAP URB', 'UND', 2, 1, 1, NULL, 2, '7750000000035', NULL, NULL, 1, 2, 1,
      'CALZADO', 'ZAPATILLAS', 'URBANAS', NULL, 'GENERICA', 'UNIDAD', 'INVIERNO', 'BASICA', NULL, NULL, 'IMPORTADO', 149.00);
+-- The model (parent) of the two jeans, that the parent-product pickers list (flag_padre 'S').
+INSERT INTO mb_demo.producto (codigo_producto, producto, nombre_producto, abreviado, codigo_unimed, codigo_categoria, codigo_linea, codigo_sublinea, idgrupo,
+    codigo_marca, flag_padre, secuencia_producto, codigotemporada, idcoleccion, categoria, linea, sublinea, grupo, marca, unidad_medida, temporada, coleccion, origen, precio)
+    VALUES ('10001000', 'JEAN CLASICO', 'JEAN CLASICO', 'JEAN CLASICO', 'UND', 1, 1, 1, 1, 1, 'S', 0, 1, 1, 'ROPA', 'PANTALONES', 'JEANS', 'CLASICO', 'TELVIZO',
+    'UNIDAD', 'VERANO', 'BASICA', 'NACIONAL', 89.90) ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.producto_caracteristica (codigo_producto, idcaracteristica, iditem) VALUES ('1000100001', 17, 1), ('1000100001', 18, 3), ('1000100002', 17, 2), ('1000100002', 18, 4);

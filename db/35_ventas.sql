@@ -103,8 +103,8 @@ CREATE TABLE IF NOT EXISTS mb_demo.cuenta_banco_pos (
     numero_actual int DEFAULT 0, nombre_pc_caja varchar(100), puerto_impresion varchar(50), flag_touch_panel varchar(1) DEFAULT 'N', flag_pos varchar(1) DEFAULT 'S',
     codigo_moneda varchar(2) DEFAULT '01', idempresa int DEFAULT 1, idsucursal int DEFAULT 1, observacion_documentos varchar(500), codigo_estado varchar(2) DEFAULT '01',
     idauditoria int DEFAULT 0, PRIMARY KEY (codigo_banco, cuenta_banco));
-INSERT INTO mb_demo.cuenta_banco_pos (codigo_banco, cuenta_banco, descripcion, serie_impresora, serie_documento, nombre_pc_caja, puerto_impresion)
-    VALUES ('01', '0001', 'CAJA 1 TIENDA DEMO', '0001', '001', 'CAJA01', 'LPT1') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.cuenta_banco_pos (codigo_banco, cuenta_banco, descripcion, serie_impresora, serie_documento, nombre_pc_caja, puerto_impresion, observacion_documentos)
+    VALUES ('01', '0001', 'CAJA 1 TIENDA DEMO', '0001', '001', 'CAJA01', 'LPT1', 'GRACIAS POR SU COMPRA') ON CONFLICT DO NOTHING;
 -- Kinds of cash movement: I ingreso / S salida; codigo_forma_pagoventa is the code under which the closing counts them.
 CREATE TABLE IF NOT EXISTS mb_demo.tipo_movimiento_caja (
     codigo_tipo_movimientocaja varchar(3) PRIMARY KEY, tipo_movimientocaja varchar(100), tipo varchar(1), codigo_forma_pagoventa varchar(3), codigo_estado varchar(2) DEFAULT '01');
