@@ -13,7 +13,7 @@ ON CONFLICT DO NOTHING;
 
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
     (4, 'idpersona', 'persona', 'Vendedores', 'SELECT p.idpersona, p.persona, p.persona AS vendedor, p.numero_identidad, p.tipo_identidad, p.direccion, p.telefono, p.email1, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 3 WHERE p.codigo_estado = ''01'''),
-    (5047, 'idpersona', 'persona', 'Vendedores', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.tipo_identidad, p.numero_identidad AS documento_identidad, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 3 WHERE p.codigo_estado = ''01'''),
+    (5047, 'codigo_vendedor', 'vendedor', 'Vendedores', 'SELECT a.codigo_vendedor, a.vendedor, a.documento_identidad, a.idpersona, a.abreviado FROM vendedor a WHERE a.codigo_estado = ''01'''),
     (5036, 'idpersona', 'persona', 'Clientes', 'SELECT * FROM busqueda_persona a'),
     (5037, 'idpersona', 'persona', 'Proveedores', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.tipo_identidad, p.direccion, p.telefono, p.email1, p.codigo_forpag, p.flag_pnatural, p.idcalificacion, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 2 WHERE p.codigo_estado = ''01'''),
     (5057, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
