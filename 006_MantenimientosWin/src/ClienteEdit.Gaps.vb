@@ -21,6 +21,10 @@ Partial Public Class ClienteEdit
         Try
             Buscar_NroDoc = False
             cbTipoDoc.Properties.DataSource = Tipo_Identidad_BL.Lista_CB()
+            cbZona.Properties.DataSource = Zonas_Comercial_BL.Listar_Todos("")
+            cbZona2.Properties.DataSource = cbZona.Properties.DataSource
+            TB_Dist = Persona_BL.traerLocales(If(_Id_Registro > 0, _Id_Registro, -1))
+            gcPrincipal.DataSource = TB_Dist
             If _Id_Registro > 0 Then
                 BE = Persona_BL.Obtener(_Id_Registro)
                 IdAuditoria = BE.IdAuditoria
@@ -48,6 +52,9 @@ Partial Public Class ClienteEdit
                 deFechaNacimiento.EditValue = BE.fecha_nac
                 txtUbigeo.EditValue = BE.Ubigeo
                 txtObservacion.EditValue = BE.observacion
+                cbZona.EditValue = BE.idzona
+                cbArea.EditValue = BE.idarea
+                cbModulo.EditValue = BE.idmodulo
                 Dim canal = Persona_BL.traerCanalCliente(_Id_Registro)
                 cboClienteCanalCliente.Codigo = canal.Idcanal
                 cboListaPrecios.Codigo = canal.Idlista

@@ -23,6 +23,6 @@ Public Class ClienteVendedor_BL
     End Function
 
     Private Const Campos As String = "vendedor, abreviado, codigo_personal, codigo_estado, codigo_cargo_vendedor, documento_identidad, direccion, telefono, fecha_nacimiento, " &
-        "fecha_ingreso, sexo, flag_cobradores, flag_vendedores, flag_comisiones, codigo_ubigeo, flag_repartidor, codigo_jefe, flag_supervisor, idpersona"
+        "fecha_ingreso, sexo, flag_cobradores, flag_vendedores, flag_comisiones, codigo_ubigeo, flag_repartidor, codigo_jefe, flag_supervisor, idpersona, flag_mayorista, idzona, idarea, idmodulo"
 
 End Class

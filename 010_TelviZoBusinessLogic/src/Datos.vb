@@ -7,9 +7,9 @@
 '   Datos.Insertar(sql, ...)                      -> Integer (runs an INSERT, returns SCOPE_IDENTITY() of it)
 '   Datos.Obtener(Of T)(sql, ...)                 -> T filled from the first row, Nothing when no row
 '   Datos.Lista(Of T)(sql, ...)                   -> List(Of T), one entity per row
-'   Datos.Llenar(row, be)                         -> be with each column copied onto the property of the same
-'                                                    name (case-insensitive, NULL skipped, value converted)
-'   Datos.DeBE(be, "@extra", v ...)               -> Object(): a @Name/value pair for every public property of be
+'   Datos.Llenar(row, be)                         -> be with each column copied onto the property (or public field) of the
+'                                                    same name (case-insensitive, NULL skipped, value converted)
+'   Datos.DeBE(be, "@extra", v ...)               -> Object(): a @Name/value pair for every public property and field of be
 '                                                    (use as the parameters of Ejecutar/Insertar: only the names the
 '                                                    SQL uses are sent)
 '   Datos.Booleano(tabla, "marca", ...)          -> tabla with those 0/1 (or 'S'/'N') columns turned into Boolean columns
@@ -76,6 +76,8 @@ Friend NotInheritable Class Datos
         For Each c As DataColumn In row.Table.Columns
             If row.IsNull(c) Then Continue For
             Dim pr = tipo.GetProperty(c.ColumnName, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
+            Dim f = If(pr Is Nothing, tipo.GetField(c.ColumnName, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase), Nothing)
+            If f IsNot Nothing Then f.SetValue(be, Convertir(row(c), f.FieldType)) : Continue For
             If pr Is Nothing OrElse Not pr.CanWrite OrElse pr.GetIndexParameters().Length > 0 Then Continue For
             pr.SetValue(be, Convertir(row(c), pr.PropertyType), Nothing)
         Next
@@ -87,6 +89,9 @@ Friend NotInheritable Class Datos
         For Each pr In be.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
             If pr.GetIndexParameters().Length > 0 Then Continue For
             l.Add("@" & pr.Name) : l.Add(pr.GetValue(be, Nothing))
+        Next
+        For Each f In be.GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance)
+            l.Add("@" & f.Name) : l.Add(f.GetValue(be))
         Next
         Return l.ToArray()
     End Function

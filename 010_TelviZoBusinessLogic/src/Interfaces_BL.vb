@@ -3,7 +3,7 @@
 Public Class Interfaces_BL
 
     Public Function traerInterfaces() As DataTable
-        Return Datos.Tabla("SELECT idinterfaces, interfaces, abreviado, codigo_estado FROM interfaces ORDER BY idinterfaces")
+        Return Datos.Tabla("SELECT idinterfaces, interfaces AS interface, abreviado, codigo_estado FROM interfaces ORDER BY idinterfaces")
     End Function
 
     ''' <summary>Interfaces for requirements (idinterfaces, interface).</summary>

@@ -17,7 +17,7 @@ Public Class Pedidos_BL
         "LEFT JOIN persona_local l ON l.idpersona = a.idpersona AND l.secuencia = a.idlocal WHERE 1 = 1"
 
     Private Const Detalle As String = "SELECT a.idpedido, a.secuencia, a.codigo_padre, a.codigo_producto, COALESCE(a.producto, pr.producto) AS producto, COALESCE(a.sku_cliente, '') AS sku_cliente, " &
-        "a.cantidad, a.cantidad_atendida, a.cantidad - a.cantidad_atendida AS diferencia, a.precio_unitario, a.precio_bruto, a.precio_publico, a.porcentaje_descuento, a.descuento, " &
+        "a.cantidad, a.cantidad_atendida, a.cantidad_atendida AS atendido_almacen, a.cantidad - a.cantidad_atendida AS diferencia, a.precio_unitario, a.precio_bruto, a.precio_publico, a.porcentaje_descuento, a.descuento, " &
         "a.porcentaje_impuesto, a.importe, a.importe AS importes, a.importe_neto, a.importe_impuesto, a.importe_total, a.flag_inafecto, 'N' AS flag_titulo, 0 AS idoferta, 0 AS precio_titulo, " &
         "COALESCE(a.obs, '') AS obs, a.flag_gasto_envio, a.codigo_estado, pr.codigo_unimed AS unidad_medida, b.idempresa, b.idsucursal, b.idalmacen, " &
         "COALESCE((SELECT SUM(s.saldo) FROM almacen_saldo s WHERE s.codigo_producto = a.codigo_producto AND s.idalmacen = b.idalmacen), 0) AS stock " &
@@ -137,7 +137,7 @@ Public Class Pedidos_BL
     End Function
 
     Public Function listarTodosTipo() As DataTable
-        Return Datos.Tabla("SELECT idpedido_tipo, descripcion FROM pedido_tipo WHERE codigo_estado = '01' ORDER BY idpedido_tipo")
+        Return Datos.Tabla("SELECT idpedido_tipo, descripcion AS tipo, descripcion, flag_txd, flag_cola FROM pedido_tipo WHERE codigo_estado = '01' ORDER BY idpedido_tipo")
     End Function
 
     Public Function listarTodosVendedoresMayorista() As DataTable
@@ -299,15 +299,18 @@ Public Class Pedidos_BL
         Return tranferenciaPedidosId(Idpedido)
     End Function
 
-    ''' <summary>Wholesale receivables by customer and age of the balance; Filtro is given SQL over a (cabecera_documento).</summary>
+    ''' <summary>Wholesale receivables by customer and age of the balance; Filtro is given SQL over b (the report's row) and f (its seller's zone).</summary>
     Public Function VerReporteMayorista(ByVal FechaInicio As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(Documento_Transaccion_BL.Cartera & Periodo(FechaInicio, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a WHERE a.saldo <> 0 ORDER BY a.persona, a.fecha_emision",
+        Return Datos.Tabla(Documento_Transaccion_BL.Cartera & Periodo(FechaInicio, FechaFin, "a.fecha_documento") & ") b" & VendedorZona & " WHERE b.saldo <> 0" & Datos.Filtro(Filtro) & " ORDER BY b.persona, b.fecha_emision",
                            "@ini", FechaInicio, "@fin", FechaFin)
     End Function
 
+    ''' <summary>The screens filter the report by b.idvendedor (the document's seller) and f.idzona (the seller's zone).</summary>
+    Private Const VendedorZona As String = " LEFT JOIN (SELECT codigo_vendedor, idzona FROM vendedor) f ON f.codigo_vendedor = b.idvendedor"
+
     ''' <summary>The same report for the orders of the period (what is ordered, delivered and owed).</summary>
     Public Function VerReporteMayoristaPed(ByVal FechaInicio As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(Documento_Transaccion_BL.Cartera & " AND a.idpedido <> 0" & Periodo(FechaInicio, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.persona, a.fecha_emision",
+        Return Datos.Tabla(Documento_Transaccion_BL.Cartera & " AND a.idpedido <> 0" & Periodo(FechaInicio, FechaFin, "a.fecha_documento") & ") b" & VendedorZona & " WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY b.persona, b.fecha_emision",
                            "@ini", FechaInicio, "@fin", FechaFin)
     End Function
 

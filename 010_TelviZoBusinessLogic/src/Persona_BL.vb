@@ -7,7 +7,7 @@ Public Class Persona_BL
         "idlead, tipo_identidad, numero_identidad, direccion_entrega, direccion, telefono, telefono2, movil, contacto, flag_extranjero, codigo_pais, referencia, " &
         "pagina_web, email1, email2, flag_multiple, flag_enviado, codigo_estado, idauditoria, nombre_comercial, codigo_forpag, idsucursal, centro_costo, " &
         "departamento, distrito, ciudad, flag_mailing, sexo, flag_fecha_nac, fecha_nac, codigo_ubigeo_ciudad, codigo_ubigeo_distrito, codigo_ubigeo_pais, " &
-        "cumpleanio, cumpleanio_dia, cumpleanio_mes, flag_frecuencia, idcalificacion, ubigeo"
+        "cumpleanio, cumpleanio_dia, cumpleanio_mes, flag_frecuencia, idcalificacion, ubigeo, idzona, idarea, idmodulo, idagencia"
 
     Private Shared Function Parametros(ByVal Lista As String) As String
         Return String.Join(", ", Array.ConvertAll(Lista.Split(","c), Function(c) "@" & c.Trim()))
@@ -129,6 +129,14 @@ Public Class Persona_BL
             l.Ejecutar("DELETE FROM persona_vendedor WHERE idpersona = @id", "@id", id)
             For Each c In BE.ClienteVendedores
                 l.Ejecutar("INSERT INTO persona_vendedor (idpersona, idvendedor) VALUES (@id, @IdVendedor)", Datos.DeBE(c, "@id", id))
+            Next
+        End If
+        If BE.Locales IsNot Nothing Then
+            l.Ejecutar("DELETE FROM persona_local WHERE idpersona = @id", "@id", id)
+            For Each c In BE.Locales
+                l.Ejecutar("INSERT INTO persona_local (idpersona, secuencia, numero_identidad, agencia, direccion, departamento, provincia, distrito, zona, idagencia, idzona, " &
+                           "ubigeo, observacion) VALUES (@id, CAST(@SECUENCIA AS int), @NUMERO_IDENTIDAD, @AGENCIA, @DIRECCION, @DEPARTAMENTO, @PROVINCIA, @DISTRITO, @ZONA, " &
+                           "@IDAGENCIA, @IDZONA, @UBIGEO, @OBSERVACION)", Datos.DeBE(c, "@id", id))
             Next
         End If
     End Sub
