@@ -1,0 +1,145 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+Imports TelviZo.BusinessEntities
+Imports TelviZo.BusinessLogic
+
+''' <summary>Commercial and administration screens of issue 30 through their main action: sellers, customers' zone and
+''' delivery places, orders by type, the wholesale analysis by zone, dispatch guides' series, the interfaces list.</summary>
+Public Class ComercialTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    Private Shared Function Campo(pantalla As Form, nombre As String) As Object
+        Return pantalla.GetType().GetField(nombre, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla)
+    End Function
+
+    <Fact>
+    Public Sub VendedorSinMayoristaGuardaNYConMayoristaGuardaSuZonaAreaYModulo()
+        Dim dni = CStr(New Random().Next(10000000, 99999999)), dni2 = CStr(CLng(dni) + 1)
+        Try
+            Using pantalla As New VendedorEdit
+                pantalla.Id_Registro = 0
+                pantalla.Show()
+                Ctl(pantalla, "txtDesc").EditValue = "VENDEDOR HC " & dni
+                Ctl(pantalla, "txtNroDoc").EditValue = dni
+                Ctl(pantalla, "chkMayorista").EditValue = "N"
+                pantalla.Grabar()
+            End Using
+            Dim id = CInt(Ejecutar("SELECT codigo_vendedor FROM vendedor WHERE documento_identidad = @d", "@d", dni))
+            Assert.Equal("N", Ejecutar("SELECT flag_mayorista FROM vendedor WHERE codigo_vendedor = @id", "@id", id))
+
+            Using pantalla As New VendedorEdit
+                pantalla.Id_Registro = id
+                pantalla.Show()
+                Ctl(pantalla, "txtNroDoc").EditValue = dni2
+                Ctl(pantalla, "chkMayorista").EditValue = "S"
+                Ctl(pantalla, "cbZona").EditValue = 2
+                Ctl(pantalla, "cbArea").EditValue = 2
+                Ctl(pantalla, "cbModulo").EditValue = 2
+                pantalla.Grabar()
+            End Using
+            Assert.Equal("S 2 2 2", Ejecutar("SELECT flag_mayorista || ' ' || idzona || ' ' || idarea || ' ' || idmodulo FROM vendedor WHERE codigo_vendedor = @id", "@id", id))
+
+            Using pantalla As New VendedorEdit
+                pantalla.Id_Registro = id
+                pantalla.Show()
+                Assert.Equal("LIMA SUR", Ctl(pantalla, "cbZona").Text)
+            End Using
+        Finally
+            Ejecutar("DELETE FROM vendedor WHERE documento_identidad IN (@d, @d2)", "@d", dni, "@d2", dni2)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClienteGuardaSuZonaYSusLocalesYLaPantallaLosMuestra()
+        Dim dni = CStr(New Random().Next(10000000, 99999999))
+        Dim BE As New Persona_BE With {.Persona = "CLIENTE HC " & dni, .Tipo_Identidad = "02", .Numero_Identidad = dni, .Flag_PNatural = "S", .Codigo_Estado = "01",
+                                       .idzona = "2", .idarea = "2", .idmodulo = "2",
+                                       .Locales = New List(Of Persona_BE.LocalesBE)({New Persona_BE.LocalesBE With {.SECUENCIA = "1", .AGENCIA = "AGENCIA SUR",
+                                           .DIRECCION = "AV. SUR 1", .DEPARTAMENTO = "LIMA", .PROVINCIA = "LIMA", .DISTRITO = "CHORRILLOS", .ZONA = "LIMA SUR",
+                                           .IDAGENCIA = "1", .IDZONA = "2", .UBIGEO = "150108"}})}
+        Dim id = Persona_BL.Nuevo(BE, 1)
+        Try
+            Assert.Equal("AV. SUR 1", Persona_BL.traerLocales(id).Rows(0)("direccion"))
+            Using pantalla As New ClienteEdit
+                pantalla.Id_Registro = id
+                pantalla.Show()
+                Assert.Equal("LIMA SUR", Ctl(pantalla, "cbZona").Text)
+                Assert.Equal("CHORRILLOS", Ctl(pantalla, "cbArea").Text)
+                Assert.Equal(1, Ctl(pantalla, "gvPrincipal").RowCount)
+                Assert.Equal(2, CType(Ctl(pantalla, "cbZona2").Properties.DataSource, DataTable).Rows.Count)
+            End Using
+        Finally
+            Ejecutar("DELETE FROM persona_local WHERE idpersona = @p", "@p", id)
+            Ejecutar("DELETE FROM persona_tipo WHERE idpersona = @p", "@p", id)
+            Ejecutar("DELETE FROM persona_contacto WHERE idpersona = @p", "@p", id)
+            Ejecutar("DELETE FROM persona WHERE idpersona = @p", "@p", id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PedidosListaElPedidoMayoristaGrabadoConElTipoDeLaPantalla()
+        Dim tipo = CInt(New Pedidos_BL().listarTodosTipo().Select("tipo = 'MAYORISTA'")(0)("idpedido_tipo"))
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 3, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IDPEDIDO_TIPO = tipo, .IMPORTE_TOTAL = 118,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118}})}
+        Assert.True(New Pedidos_BL().nuevo(BE))
+        Try
+            Using pantalla As New Pedidos
+                pantalla.Show()
+                Ctl(pantalla, "cbPedidoTipo").EditValue = tipo
+                pantalla.hilo_inicio()
+                Assert.Single(CType(Campo(pantalla, "TB"), DataTable).Select("idpedido = " & BE.IDPEDIDO))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnalisisMayoristaFiltraPorLaZonaDelVendedor()
+        Dim id = Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today,
+            .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 118,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 2,
+            .Precio_Unitario = 59, .Importe_Total = 118}})}, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Try
+            Using pantalla As New AnalisisMayorista
+                pantalla.Show()
+                For Each zona In {1, 2}
+                    Ctl(pantalla, "cbZona").EditValue = zona
+                    pantalla.actualizar_inicio()
+                    Assert.Null(Campo(pantalla, "msg_error"))
+                    ' Seller 1 is of zone 1.
+                    Assert.Equal(If(zona = 1, 1, 0), CType(Campo(pantalla, "TB"), DataTable).Select("idtransaccion = " & id).Length)
+                Next
+            End Using
+        Finally
+            Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @t", "@t", id)
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @t", "@t", id)
+            Ejecutar("DELETE FROM torberio_queue.dbo.QUEUE_MQ WHERE queue = 'DOCUMENTO_VENTA' AND IDORDER = @t", "@t", CStr(id))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GuiasPedidosProponeElNumeroSiguienteDeLaSerie()
+        Using pantalla As New GuiasPedidos
+            pantalla.Show()
+            Dim serie = Ctl(pantalla, "cboSeries").EditValue
+            Assert.IsType(Of Integer)(serie)
+            Assert.Equal(Kardex_BL.maximoNroDocumento("005", serie, 1) + 1, CInt(Ctl(pantalla, "txtNumero_documento").EditValue))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InterfacesMuestraElNombreDeCadaInterface()
+        Using pantalla As New Man_Interfaces
+            pantalla.Show()
+            Dim primera = New Interfaces_BL().traerInterfacesPorId(Ctl(pantalla, "gvInterfaces").GetRowCellValue(0, "idinterfaces"))
+            Assert.Equal(primera.Interfaces, Ctl(pantalla, "gvInterfaces").GetRowCellValue(0, "interface"))
+        End Using
+    End Sub
+
+End Class
