@@ -1,11 +1,20 @@
 ﻿' Written for the build: the lost parts of InitializeComponent that placed the header of the form (customer,
-' document, date, seller, distribution order, notes) between the document row and the grid, with their captions.
+' document, date, seller, distribution order, notes) between the document row and the grid, with their captions,
+' and docked the bars' dock controls (the bottom one holds the Agregar/Eliminar/Guardar/Salir bar).
 ' The finders' kinds follow what the code reads from them: the customer's numero_identidad and direccion, the
 ' seller's code (Idvendedor) and the order's idvendedor.
 Partial Class ControlActivosEdit
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart3()
+        Me.barDockControlTop.CausesValidation = False
+        Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlBottom.CausesValidation = False
+        Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlLeft.CausesValidation = False
+        Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlRight.CausesValidation = False
+        Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
         Me.LabelControl1.Appearance.Font = New System.Drawing.Font("Arial", 9.75!)
         Me.LabelControl1.Appearance.Options.UseFont = True
         Me.LabelControl1.Location = New System.Drawing.Point(28, 40)
@@ -92,6 +101,8 @@ Partial Class ControlActivosEdit
         Me.txtDireccion.Properties.ReadOnly = True
         Me.cboSeries.Location = New System.Drawing.Point(290, 9)
         Me.cboSeries.Name = "cboSeries"
+        Me.cboSeries.Properties.DisplayMember = "serie"
+        Me.cboSeries.Properties.ValueMember = "numero_serie"
         Me.txtNumero_documento.Location = New System.Drawing.Point(401, 9)
         Me.txtNumero_documento.Name = "txtNumero_documento"
         Me.txtNumero_documento.Size = New System.Drawing.Size(110, 22)

@@ -1,6 +1,9 @@
-' SPM.ImprimirTicket, electronic receipt part: the summary value (the DigestValue of the signed XML)
+﻿' SPM.ImprimirTicket, electronic receipt part: the summary value (the DigestValue of the signed XML)
 ' and the QR image printed on an electronic ticket. Both read the signed XML that SPM.GenerarXML left
-' in the folder of the setting XML (named ...-<series>-<number>.XML).
+' in the folder of the setting XML (named <RUC>-<type>-<series>-<number>.XML). A sale that has none yet
+' gets it as SPM makes it: the sale is written as SPM's invoice text (folder of the setting TXT), read by
+' SPM's loader (Helper) and turned into the signed UBL XML by GenerarXML.fnXmL (FirmarXML signs it with
+' the company's certificate, settings Certificados and ClaveCertificado).
 Imports System.Configuration
 Imports System.IO
 Imports System.Text.RegularExpressions
@@ -12,7 +15,7 @@ Namespace Global.SPM
         ''' <summary>The DigestValue of the signed XML of the sale document Idtransaccion ("" if there is none).</summary>
         Public Function getValorResumen(ByVal Idtransaccion As Object, Optional ByVal Conexion As String = "") As String
             Dim cab = TelviZo.BusinessLogic.Documento_Transaccion_BL.Obtener_Cabecera(Idtransaccion)
-            Dim xml As String = BuscarXml("", CInt(cab.Numero_Serie), CLng(cab.Numero_Documento))
+            Dim xml As String = XmlFirmado(Idtransaccion, "", CInt(cab.Numero_Serie), CLng(cab.Numero_Documento))
             If xml Is Nothing Then Return ""
             Dim doc As New System.Xml.XmlDocument()
             doc.Load(xml)
@@ -27,12 +30,84 @@ Namespace Global.SPM
         Public Sub getSetImage(ByVal Idtransaccion As Object, ByVal Ruta As String, Optional ByVal Conexion As String = "")
             Dim m As Match = Regex.Match(Path.GetFileNameWithoutExtension(Ruta.Replace("\", "/")), "^([A-Za-z]*)(\d+)-(\d+)$")
             If Not m.Success Then Throw New ArgumentException("La ruta no nombra un comprobante: " & Ruta)
-            Dim xml As String = BuscarXml(m.Groups(1).Value, CInt(m.Groups(2).Value), CLng(m.Groups(3).Value))
+            Dim xml As String = XmlFirmado(Idtransaccion, m.Groups(1).Value, CInt(m.Groups(2).Value), CLng(m.Groups(3).Value))
             If xml Is Nothing Then Throw New FileNotFoundException("No existe el XML firmado del comprobante " & m.Value)
             Using imagen As System.Drawing.Image = New GenerarXML().fnHash(xml, Path.GetFileName(xml))
-                If Not File.Exists(Ruta) Then imagen.Save(Ruta, System.Drawing.Imaging.ImageFormat.Bmp)
+                ' Saved through a stream, so the path's backslashes are read as the program's other file calls read them.
+                If Not File.Exists(Ruta) Then
+                    Using archivo As FileStream = File.Create(Ruta)
+                        imagen.Save(archivo, System.Drawing.Imaging.ImageFormat.Bmp)
+                    End Using
+                End If
             End Using
         End Sub
+
+        ''' <summary>The sale's signed XML: the one in the XML folder, else the one SPM makes now from the sale (Nothing when it can't).</summary>
+        Private Shared Function XmlFirmado(ByVal Idtransaccion As Object, ByVal Prefijo As String, ByVal Serie As Integer, ByVal Numero As Long) As String
+            Dim xml As String = BuscarXml(Prefijo, Serie, Numero)
+            If xml IsNot Nothing Then Return xml
+            Dim ds As DataSet = CargarComprobante(Idtransaccion, Prefijo, Serie, Numero)
+            If ds Is Nothing OrElse Not New GenerarXML().fnXmL(CStr(ds.Tables(0).Rows(0)("vcNomArchivo")), ds) Then Return Nothing
+            Return BuscarXml(Prefijo, Serie, Numero)
+        End Function
+
+        ''' <summary>
+        ''' Writes the sale as SPM's invoice text (one line per item, fields split by |: the header in the
+        ''' first 28 positions and from 45 on, the item from 28 to 44 and 47 to 54) and loads it with SPM's
+        ''' Helper; then adds the columns the text does not carry. Nothing when the sale does not exist.
+        ''' </summary>
+        Private Shared Function CargarComprobante(ByVal Idtransaccion As Object, ByVal Prefijo As String, ByVal Serie As Integer, ByVal Numero As Long) As DataSet
+            Dim cab = TelviZo.BusinessLogic.Documento_Transaccion_BL.Obtener_Cabecera(Idtransaccion)
+            If cab.IdTransaccion = 0 Then Return Nothing
+            Dim doc = TelviZo.BusinessLogic.Documento_BL.Obtener(cab.Codigo_Documento)
+            Dim tipo As String = If(doc IsNot Nothing AndAlso Not String.IsNullOrEmpty(doc.Codigo_Tributario), doc.Codigo_Tributario, Right(cab.Codigo_Documento, 2))
+            If Prefijo = "" Then Prefijo = If(tipo = "01", "F", "B")
+            Dim ruc As String = ConfigurationManager.AppSettings("ruc_empresa")
+            Dim numeroSunat As String = Prefijo & Format(Serie, "000") & "-" & Numero
+            Dim nombre As String = ruc & "-" & tipo & "-" & numeroSunat
+            Dim identidad As String = If(cab.Identidad, "")
+            Dim tipoIdentidad As String = If(String.IsNullOrEmpty(cab.Tipo_Identidad_Sunat), If(identidad.Length = 11, "6", If(identidad.Length = 8, "1", "0")), cab.Tipo_Identidad_Sunat)
+            Dim n = Function(v As Object) Format(CDec(If(IsDBNull(v) OrElse v Is Nothing, 0, v)), "0.00")
+            Dim texto As New System.Text.StringBuilder()
+            Dim i As Integer = 0
+            For Each d In cab.Detalles
+                i += 1
+                Dim f(58) As String
+                For k = 0 To 58 : f(k) = "" : Next
+                If i = 1 Then
+                    f(0) = "G" : f(1) = "1" : f(4) = ConfigurationManager.AppSettings("razon_social_pos") : f(5) = ConfigurationManager.AppSettings("cabecera_reporte_empresa")
+                    f(6) = ruc : f(7) = tipo : f(8) = numeroSunat : f(10) = identidad : f(11) = tipoIdentidad : f(12) = cab.Nombre
+                    f(14) = "1001" : f(15) = n(cab.Importe_Total - cab.Importe_IGV - cab.Importe_Inafecto) : f(16) = "1002" : f(17) = n(cab.Importe_Inafecto)
+                    f(19) = "0" : f(21) = "0" : f(22) = n(cab.Importe_Total) : f(25) = "PEN" : f(26) = "2.1" : f(27) = "2.0"
+                    f(45) = If(cab.Direccion_Entrega, "") : f(56) = n(cab.Importe_Descuento) : f(58) = "0"
+                End If
+                Dim cantidad As Decimal = If(d.Cantidad = 0, 1, d.Cantidad)
+                f(28) = CStr(i) : f(29) = d.Codigo_Producto : f(30) = If(String.IsNullOrEmpty(d.Producto), d.Codigo_Producto, d.Producto) : f(31) = Format(d.Cantidad, "0.##")
+                f(32) = If(String.IsNullOrEmpty(d.Codigo_UniMed_SUNAT), "NIU", d.Codigo_UniMed_SUNAT) : f(33) = n((d.Importe_Total - d.Importe_Impuesto) / cantidad)
+                f(34) = n(d.Importe_Total - d.Importe_Impuesto) : f(35) = "01" : f(36) = n(d.Importe_Total) : f(37) = n(d.Importe_Impuesto) : f(38) = "0"
+                f(39) = "10" : f(40) = "1000" : f(41) = "IGV" : f(42) = "VAT" : f(44) = n(d.Descuento) : f(50) = "0" : f(54) = "0"
+                texto.AppendLine(String.Join("|", f).Replace(vbCr, " ").Replace(vbLf, " "))
+            Next
+            If i = 0 Then Return Nothing
+            Dim carpeta As String = ConfigurationManager.AppSettings("TXT")
+            Directory.CreateDirectory(carpeta)
+            Dim archivo As String = Path.Combine(carpeta, nombre & ".txt")
+            File.WriteAllText(archivo, texto.ToString(), System.Text.Encoding.GetEncoding("iso-8859-1"))
+            Dim helper As New Helper()
+            Dim ds As DataSet = helper.DefineDatasetSUNAT()
+            helper.CargaLaFacturaTxtAlDataSet(archivo, ds)
+            If ds.Tables(0).Rows.Count = 0 Then Return Nothing
+            Dim g As DataRow = ds.Tables(0).Rows(0)
+            g("vcNomArchivo") = nombre
+            g("Porc_Impuesto") = Format(If(cab.Porc_Impuesto = 0, Val(ConfigurationManager.AppSettings("IGV")), cab.Porc_Impuesto), "0.00")
+            g("vcIGV") = n(cab.Importe_IGV) : g("IMPORTE_ICBPER") = n(cab.IMPORTE_ICBPER)
+            g("FlagTransferenciaGratuita") = "N" : g("formaPagoDias") = "001"
+            g("MontoLetra") = New NumLetra().Convertir(n(cab.Importe_Total), True, "SOLES")
+            For Each r As DataRow In ds.Tables(1).Rows
+                r("flag_inafecto") = "N" : r("FlagTransferenciaGratuitaD") = "N"
+            Next
+            Return ds
+        End Function
 
         ''' <summary>The newest XML in the XML folder named ...-[Prefijo]Serie-Numero.xml (zeros ignored).</summary>
         Private Shared Function BuscarXml(ByVal Prefijo As String, ByVal Serie As Integer, ByVal Numero As Long) As String

@@ -1,0 +1,72 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+
+''' <summary>Point-of-sale and distribution screens: the electronic ticket of a sale, the loan-of-assets and deposit forms.</summary>
+Public Class PantallasPuntoVentaTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    ''' <summary>The ticket of a sale made here (VentaRapidaRetail.Ticket with IsFacElectronica 1): its QR bitmap and summary value come
+    ''' from the signed XML that SPM makes from the sale. The company's certificate is the stand-in stubs/Certificado makes.</summary>
+    <Fact>
+    Public Sub Ticket_electronico_trae_el_qr_y_el_resumen_del_xml_firmado_de_la_venta()
+        Dim raiz = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
+        Process.Start("bash", """" & raiz & "/stubs/Certificado/crear.sh"" """ & raiz & "/006_MantenimientosWin/src/App.config""").WaitForExit()
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), Nothing, Nothing)
+        Dim cab = TelviZo.BusinessLogic.DocumentoVenta_BL.ObtenerCabecera(id, "")
+        Dim numero = "B" & Format(cab.Numero_Serie, "000") & "-" & Format(Val(cab.Numero_Documento), "0000000")
+        Dim bmp = ConfigurationManager.AppSettings("PDF") & "\\" & numero & ".bmp"
+        Dim ticket As New SPM.ImprimirTicket
+
+        ticket.getSetImage(id, bmp)
+
+        Using qr = System.Drawing.Image.FromFile(bmp.Replace("\", "/").Replace("//", "/"))
+            Assert.True(qr.Width > 0)
+        End Using
+        Dim xml = Path.Combine(ConfigurationManager.AppSettings("XML"), ConfigurationManager.AppSettings("ruc_empresa") & "-03-B" & Format(cab.Numero_Serie, "000") & "-" & cab.Numero_Documento & ".XML")
+        Dim doc As New System.Xml.XmlDocument With {.PreserveWhitespace = True}
+        doc.Load(xml)
+        Assert.Equal("Invoice", doc.DocumentElement.LocalName)
+        Assert.Contains("118.00", doc.InnerXml)
+        Dim resumen = ticket.getValorResumen(id)
+        Assert.NotEqual("", resumen)
+        Assert.Equal(resumen, doc.GetElementsByTagName("DigestValue", "http://www.w3.org/2000/09/xmldsig#")(0).InnerText)
+    End Sub
+
+    ''' <summary>A new loan of assets (Comodato > Nuevo) and the asset form: header fields with their captions above the grid, the bar on its dock.</summary>
+    <Fact>
+    Public Sub Comodato_y_activo_muestran_la_cabecera_y_su_barra()
+        For Each pantalla As Form In {New ComodatoEdit, New ControlActivosEdit}
+            Using pantalla
+                pantalla.Show()
+                Assert.Equal("Cliente :", Ctl(pantalla, "LabelControl1").Text)
+                Dim grid As Control = Ctl(pantalla, "GridControl1")
+                For Each nombre In {"cboClientes", "txtRuc", "txtDireccion", "deFechaInicio", "cboVendedor", "cboOrdenDistribucion", "txtGlosa", "txtReferencia"}
+                    Dim c As Control = Ctl(pantalla, nombre)
+                    Assert.True(c.Bottom <= grid.Top AndAlso c.Top > 30, nombre)
+                Next
+                Assert.Equal(General.eBusqueda_Nuevo.Vendedores, Ctl(pantalla, "cboVendedor").TipoBusqueda)
+                Dim abajo As Control = Ctl(pantalla, "barDockControlBottom")
+                Assert.Equal(DockStyle.Bottom, abajo.Dock)
+                Assert.True(abajo.Height > 0)
+            End Using
+        Next
+    End Sub
+
+    ''' <summary>DepositosGarantiasEdit: the products, cash, deposits and contract tabs, and its own buttons first on the bar.</summary>
+    <Fact>
+    Public Sub Deposito_en_garantia_muestra_sus_pestanas_y_botones()
+        Using pantalla As New DepositosGarantiasEdit
+            pantalla.Show()
+            Dim tabs As DevExpress.XtraTab.XtraTabControl = Ctl(pantalla, "XtraTabControl1")
+            Assert.Equal({"Productos", "Ingreso a Caja", "Depósitos", "Contrato"}, tabs.TabPages.Cast(Of Control).Select(Function(t) t.Text))
+            Dim barra As DevExpress.XtraBars.Bar = Ctl(pantalla, "Bar1")
+            Assert.Equal({"Agregar", "Eliminar", "Guardar", "Salir"}, barra.LinksPersistInfo.Cast(Of DevExpress.XtraBars.LinkPersistInfo).Select(Function(l) l.Item.Caption))
+            Assert.Equal("Caja :", Ctl(pantalla, "LabelControl9").Text)
+        End Using
+    End Sub
+
+End Class
