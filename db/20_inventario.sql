@@ -167,6 +167,8 @@ INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT 
 -- The administrator may read, write and annul every movement in the demo warehouses (only user Q edits privileges on screen)
 INSERT INTO mb_demo.almacen_privilegio (idalmacen, codigo_usuario, idmovimiento, flag_r, flag_w, flag_d) SELECT a.idalmacen, 'ADMIN', m.idmovimiento, 'S', 'S', 'S' FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
 INSERT INTO mb_demo.almacen_empresa (idalmacen, idempresa) VALUES (1, 1), (2, 1);
+-- The warehouse requirement's document (the requirement lists show the documents with flag_requerimiento)
+INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, flag_requerimiento, flag_serie) VALUES ('RQ', 'REQUERIMIENTO', 'REQ', 'S', 'N');
 INSERT INTO mb_demo.tipo_cola (idtipocola, descripcion) VALUES (1, 'PEDIDOS'), (2, 'TRANSFERENCIAS'), (3, 'REPOSICIONES');
 INSERT INTO mb_demo.separacion_tipo (idseparacion_tipo, separacion_tipo) VALUES (1, 'RESERVA PARA CLIENTE'), (2, 'RESERVA PARA EVENTO'), (3, 'RESERVA PARA TIENDA');
 INSERT INTO mb_demo.tipo_localizacion (idtipo_localizacion, tipo_localizacion, nivel) VALUES (1, 'PAIS', 1), (2, 'DEPARTAMENTO', 2), (3, 'PROVINCIA', 3), (4, 'DISTRITO', 4);

@@ -157,13 +157,13 @@ Public Class Compra_Orden_BL
         "idproyecto, mes_gasto, codigo_estado, flag_sin_interface, flag_comparativo, flag_complementaria, flag_predistribuida, porcentaje, idtipo_costeo_importacion, " &
         "idtipo_embarque, idadjuntar, referencia, solicitante"
 
-    ' The header columns whose field the entity sets: one left Nothing keeps the column's default or stored value
+    ' The header columns whose field the entity sets: one left Nothing (or an unset date) keeps the column's default or stored value
     ' (the order's flags, which the trays read as 'S'/'N').
     Private Shared Function Fijados(ByVal BE As Compra_Orden_BE) As List(Of String)
         Dim p = Datos.DeBE(BE)
         Dim nulos As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
         For i = 0 To p.Length - 2 Step 2
-            If p(i + 1) Is Nothing Then nulos.Add(CStr(p(i)).Substring(1))
+            If p(i + 1) Is Nothing OrElse (TypeOf p(i + 1) Is Date AndAlso CDate(p(i + 1)).Year < 1753) Then nulos.Add(CStr(p(i)).Substring(1))
         Next
         Return Campos.Split(","c).Select(Function(c) c.Trim()).Where(Function(c) Not nulos.Contains(c)).ToList()
     End Function

@@ -1,0 +1,52 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+Imports TelviZo.BusinessLogic
+
+''' <summary>The purchase order and goods entry screens of issues 32 and 33, opened as their lists open them.</summary>
+Public Class PantallasComprasInventarioTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    ''' <summary>A new order (Tran_Orden_Compra > Nuevo) holds the day's dollar rate that Validar_Cabecera asks for.</summary>
+    <Fact>
+    Public Sub OrdenNuevaTomaElTipoDeCambioDelDia()
+        Using pantalla As New Tran_Orden_Compra_Edit
+            pantalla.Id_Registro = 0
+            pantalla.Show()
+            Dim BE = CType(GetType(Tran_Orden_Compra_Edit).GetField("BE", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), Compra_Orden_BE)
+            Assert.NotEqual(0D, BE.Tipo_Cambio)
+            Assert.Equal(Tipo_Cambio_BL.Obtener_TC_Venta("02", Today), BE.Tipo_Cambio)
+        End Using
+    End Sub
+
+    ''' <summary>Parte de Entrada Directa > Generar Parte de Entrada: the order's pending line comes into the entry, in the
+    ''' order's warehouse, each caption on its field's row.</summary>
+    <Fact>
+    Public Sub ParteDeEntradaCargaLaLineaPendienteDeLaOrden()
+        Dim producto = "E" & Now.Ticks
+        Dim orden As New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
+            .Detalles = New List(Of Compra_Orden_BE.DetalleBE) From {New Compra_Orden_BE.DetalleBE With {.Codigo_Producto = producto, .Cantidad = 10, .Cantidad_Atendida = 4,
+                .Precio_Unitario = 3, .Precio_Total = 30, .Codigo_UniMed = "UND", .idalmacen = 1}}}
+        Dim id = Compra_Orden_BL.Nuevo(orden, Nothing, Nothing)
+        Using pantalla As New ParteEdit
+            pantalla.IdRegistro = 0
+            pantalla.Codigo_Documento = "007"
+            pantalla.IdOrden = id
+            pantalla.Show()
+            Dim fila = Assert.Single(CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Cast(Of DataRow))
+            Assert.Equal(producto, fila("codigo_producto"))
+            Assert.Equal(6D, CDec(fila("cantidad")))
+            Assert.Equal(id, CInt(fila("idorden")))
+            Assert.Equal(18D, CDec(fila("costo_movimiento")))
+            Assert.Equal(1, CInt(Ctl(pantalla, "cbAlmacen").EditValue))
+            For Each par In {({"LabelControl1", "cbAlmacen"}), ({"LabelControl3", "cbMovimiento"}), ({"LabelControl7", "deFechaEmision"}), ({"LabelControl5", "txtObs"})}
+                Dim etiqueta As Control = Ctl(pantalla, par(0)), campo As Control = Ctl(pantalla, par(1))
+                Assert.True(Math.Abs(etiqueta.Top - campo.Top) < 8 AndAlso etiqueta.Left < campo.Left AndAlso Not etiqueta.Text.StartsWith("Label"), par(0))
+            Next
+        End Using
+    End Sub
+
+End Class
