@@ -23,7 +23,9 @@ Public Class Reposiciones_BL
     Private Const Lineas As String = "SELECT a.idreposicion, a.fecha_emision, a.fecha_vence, t.tipo, ao.almacen AS almacen_origen, ad.almacen AS almacen_destino, a.glosa, " &
         "a.codigo_estado, e.estado, a.estado_envio_cola AS CODIGO_ESTADO_COLA, ec.estado AS ESTADO_COLA, d.iditem, d.codigo_producto, p.producto, " &
         "d.codigo_producto AS codigo_producto_conversion, p.codigo_unimed AS unidad_medida, d.cantidad AS cantidad_solicitada, d.cantidad_atendida AS cantidad, " &
-        "d.cantidad_despachada, d.cantidad_entregada FROM reposicion_cabecera a JOIN reposicion_detalle d ON d.idreposicion = a.idreposicion " &
+        "d.cantidad_despachada, d.cantidad_entregada, a.idalmacen_origen, a.idalmacen_destino, ad.idsucursal AS idsucursal_destino, a.idtipo, " &
+        "COALESCE(l.idpersona, 0) AS idpersona, a.idkardex_origen AS idkardex, a.idauditoria, 'TRF-' || CAST(a.idreposicion AS varchar(10)) AS documento " &
+        "FROM reposicion_cabecera a JOIN reposicion_detalle d ON d.idreposicion = a.idreposicion LEFT JOIN reposicion_local l ON l.idlocal = a.idlocal " &
         "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto LEFT JOIN reposicion_tipo t ON t.idtipo = a.idtipo " &
         "LEFT JOIN almacen ao ON ao.idalmacen = a.idalmacen_origen LEFT JOIN almacen ad ON ad.idalmacen = a.idalmacen_destino " &
         "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado LEFT JOIN estado ec ON ec.codigo_estado = a.estado_envio_cola " &

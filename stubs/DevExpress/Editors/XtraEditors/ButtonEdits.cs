@@ -625,7 +625,7 @@ namespace DevExpress.XtraEditors
 
         public override string GetDisplayText()
         {
-            var parts = new HashSet<string>(Convert.ToString(EditValue ?? "").Split(Properties.SeparatorChar).Select(p => p.Trim()));
+            var parts = new HashSet<string>(Convert.ToString(EditValue ?? "").Split(Properties.SeparatorChar).Select(p => p.Trim()).Where(p => p.Length > 0));
             var names = Properties.Items.Where(i => parts.Contains(Convert.ToString(i.Value, CultureInfo.InvariantCulture).Trim())).Select(i => i.ToString()).ToList();
             return names.Count > 0 ? string.Join(Separator, names) : Convert.ToString(EditValue ?? "");
         }
