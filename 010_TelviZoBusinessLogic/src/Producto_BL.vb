@@ -91,6 +91,7 @@ Public Class Producto_BL
             "(SELECT MAX(d.costo_movimiento) " & Kardex & " AND d.idkardex = (SELECT MAX(d2.idkardex) FROM detalle_kardex d2 WHERE d2.codigo_producto = a.codigo_producto)) AS costo_movimiento, " &
             "COALESCE((SELECT MAX(c.precio_compra) FROM producto_compra c WHERE c.codigo_producto = a.codigo_producto AND (@prov = 0 OR c.idpersona = @prov)), 0) AS importe, " &
             "(SELECT MAX(m.abreviado) FROM producto_compra c JOIN moneda m ON m.codigo_moneda = c.codigo_moneda_compra WHERE c.codigo_producto = a.codigo_producto) AS moneda_abreviado, " &
+            "(SELECT MAX(c.codigo_moneda_compra) FROM producto_compra c WHERE c.codigo_producto = a.codigo_producto AND (@prov = 0 OR c.idpersona = @prov)) AS codigo_moneda, " &
             "CASE WHEN EXISTS (SELECT 1 FROM acuerdo_proveedor_detalle ad JOIN acuerdo_proveedor ap ON ap.idacuerdo = ad.idacuerdo WHERE ad.codigo_producto = a.codigo_producto " &
             "AND ap.codigo_estado <> '05' AND (@prov = 0 OR ap.idproveedor = @prov)) THEN 'S' ELSE 'N' END AS flag_acuerdo FROM producto a ") &
             Busqueda(TipoBusqueda, Filtro) & Familia(Codigo_Categoria, Codigo_Linea) & Datos.Filtro(FiltroGeneral) &
