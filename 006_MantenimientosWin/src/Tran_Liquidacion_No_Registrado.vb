@@ -213,8 +213,8 @@ Partial Public Class Tran_Liquidacion_No_Registrado
         BE.IdPersona = Val(busAuxiliar.Codigo)
         BE.Persona = busAuxiliar.Descripcion
         BE.Analitico_Contable = txtAnalitico.EditValue
-        BE.Centro_Costo = busCentroCostos.Codigo
-        BE.Codigo_Documento = busDocumento.Codigo
+        BE.Centro_Costo = busCentroCostos.Codigo & ""
+        BE.Codigo_Documento = busDocumento.Codigo & ""
         BE.Documento = txtDocumento.EditValue
         BE.Doc = busDocumento.Descripcion
         BE.Importe = Math.Abs(CDec(txtImporte.EditValue))

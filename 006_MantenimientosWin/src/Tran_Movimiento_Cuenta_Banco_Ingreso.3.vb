@@ -41,6 +41,7 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_Ingreso
                 Dr.Item("indice") = Indice
             Next
             cbBancoCuenta.Properties.DataSource = Tbcajas
+            TB_Banco_Cuenta = Tbcajas
             cbBancoCuenta.EditValue = 1
 
             If General.CredencialSistema = General.eCredencial.Sistemas Then

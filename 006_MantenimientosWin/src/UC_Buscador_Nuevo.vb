@@ -876,6 +876,10 @@ Public Class UC_Buscador_Nuevo
 
         ' Llamada necesaria para el diseñador.
         InitializeComponent()
+        ' The form that holds the finder gives it its size and scales it; under Mono a user control that scales
+        ' by its own font also widens itself (its docked box's new width comes back through popTexto_SizeChanged),
+        ' and the boxes of the line dialogs ran past their right edge.
+        AutoScaleMode = AutoScaleMode.Inherit
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
         Modulo = eModulo.SIN_MODULO_ESPECIFICADO
