@@ -78,6 +78,8 @@ Public Class Man_Centro_Costo_Contable_Edit
     Sub Inicio()
         Try
             ValidaUsuario()
+            If _Anio = 0 Then _Anio = Now.Year
+            If _IdPlanContable = 0 Then _IdPlanContable = Plan_Contable_BL.traerIDPlanContablePorEmpresaPorAnio()
 
             ' Only last-level accounts of the set chart and year are offered; a null
             ' flag_automatico counts as 'N', so those accounts stay in the list.
@@ -106,6 +108,26 @@ Public Class Man_Centro_Costo_Contable_Edit
     End Sub
 
     Sub Grabar()
-
+        Try
+            If cbCC.EditValue Is Nothing OrElse CStr(cbCC.EditValue) = "" Then
+                AlertControl1.Show(Me, "Denegado", "Debe elegir el centro de costo", "", My.Resources.problema)
+                Exit Sub
+            End If
+            BE.IdCC = If(_IdCC = 0, cbCC.GetColumnValue("idcc"), _IdCC)
+            BE.Centro_Costo = cbCC.EditValue
+            BE.IdPlanContable = _IdPlanContable
+            BE.Debe_Auto = busCtaDebe.Codigo
+            BE.Haber_Auto = busCtaHaber.Codigo
+            BE.Codigo_Estado = chEstado.EditValue
+            BE.IdAuditoria = IdAuditoria
+            If Centro_Costo_BL.Grabar_Destino_Contable(BE) Then
+                AlertControl1.Show(Me, "Registro", "Se grabo el destino contable del centro de costo: " & cbCC.Text, "Ok", My.Resources.ok)
+                Salir()
+            Else
+                AlertControl1.Show(Me, "Error", "No se grabo el registro", "error", My.Resources.problema)
+            End If
+        Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        End Try
     End Sub
 End Class

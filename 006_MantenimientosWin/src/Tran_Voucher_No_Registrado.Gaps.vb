@@ -7,6 +7,7 @@ Partial Public Class Tran_Voucher_No_Registrado
     Public Sub Inicio()
         Try
             cbTipoAuxiliar.Properties.DataSource = Varios_BL.Lista_CB_Tipo_Persona()
+            busCuenta.Filtro = "a.anio='" & If(_BE.Fecha.Year > 1, _BE.Fecha.Year, If(_Fecha.Year > 1, _Fecha.Year, Now.Year)) & "' AND ISNULL(a.flag_automatico,'N')<>'S' AND a.flag_ultimonivel='S'"
             If _BE.Cuenta <> "" Then
                 busCuenta.Codigo = _BE.Cuenta
                 busPartida.Codigo = _BE.Partida
@@ -67,14 +68,14 @@ Partial Public Class Tran_Voucher_No_Registrado
         Actualizar()
         _BE.Cuenta = busCuenta.Codigo
         _BE.Cuenta_Nombre = busCuenta.Descripcion
-        _BE.Partida = busPartida.Codigo
+        _BE.Partida = busPartida.Codigo & ""
         _BE.Glosa = txtGlosa.EditValue
         _BE.Tipo_Persona = Val(cbTipoAuxiliar.EditValue)
         _BE.IdPersona = Val(busAuxiliar.Codigo)
         _BE.Persona = busAuxiliar.Descripcion
         _BE.Analitico = txtAnalitico.EditValue
-        _BE.Centro_Costo = busCentroCostos.Codigo
-        _BE.Codigo_Documento = busDocumento.Codigo
+        _BE.Centro_Costo = busCentroCostos.Codigo & ""
+        _BE.Codigo_Documento = busDocumento.Codigo & ""
         _BE.Documento = txtDocumento.EditValue
         _BE.DH = rgDebeHaber.EditValue
         _BE.Fecha = deFechaEmision.EditValue

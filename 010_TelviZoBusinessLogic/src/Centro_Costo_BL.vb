@@ -26,4 +26,13 @@ Public Class Centro_Costo_BL
             New Centro_Costo_BE.DetalleBE.DetalleDestinoContableBE)
     End Function
 
+    ''' <summary>Saves the debit and credit accounts of the centre for the plan (new or changed), with its audit trail.</summary>
+    Public Shared Function Grabar_Destino_Contable(ByVal BE As Centro_Costo_BE.DetalleBE.DetalleDestinoContableBE) As Boolean
+        BE.IdAuditoria = Datos.Auditar(BE.IdAuditoria, If(BE.IdAuditoria = 0, "CREACION", "MODIFICACION"))
+        Return Datos.Ejecutar("INSERT INTO centro_costo_destino_contable (idcc, centro_costo, idplancontable, debe_auto, haber_auto, codigo_estado, idauditoria) " &
+                              "VALUES (@IdCC, @Centro_Costo, @IdPlanContable, @Debe_Auto, @Haber_Auto, COALESCE(@Codigo_Estado, '01'), @IdAuditoria) " &
+                              "ON CONFLICT (idcc, centro_costo, idplancontable) DO UPDATE SET debe_auto = EXCLUDED.debe_auto, haber_auto = EXCLUDED.haber_auto, " &
+                              "codigo_estado = EXCLUDED.codigo_estado, idauditoria = EXCLUDED.idauditoria", Datos.DeBE(BE)) > 0
+    End Function
+
 End Class

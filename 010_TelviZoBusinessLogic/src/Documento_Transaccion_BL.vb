@@ -46,13 +46,16 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>Wholesale documents of the period (dates unset: all) with their balance; Filtro is given SQL over a (document),
     ''' b (persona), c (documento), f (forma_pago), j (orden_distribucion). The flags of the longer form keep only the documents
-    ''' with a balance (Con_Saldo), without one (Cancelados) or all.</summary>
+    ''' with a balance (Con_Saldo), without one (Cancelados) or all. flag_periodo_cerrado: the sales book's period of the document
+    ''' is closed; ok is the unticked Boolean mark of the lists that pick documents.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String, Optional ByVal FechaCorte As Object = Nothing,
                                                  Optional ByVal Cancelados As Boolean = False, Optional ByVal Con_Saldo As Boolean = False, Optional ByVal Todos As Boolean = False,
                                                  Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False) As DataTable
         Dim saldo = If(Con_Saldo, " WHERE a.saldo <> 0", If(Cancelados, " WHERE a.saldo = 0", ""))
-        Return Datos.Tabla(Cartera & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & " ORDER BY a.fecha_documento DESC, a.idtransaccion DESC",
-                           "@ini", FechaIni, "@fin", FechaFin)
+        Return Datos.Booleano(Datos.Tabla("SELECT a.*, COALESCE((SELECT k.flag_cerrado FROM libro_contable_cierre k JOIN libro_contable_detalle l ON l.codigo_libro = k.codigo_libro " &
+                           "AND l.concepto = 'REGISTRO DE VENTAS' WHERE k.anio = EXTRACT(YEAR FROM a.fecha_documento) AND k.mes = EXTRACT(MONTH FROM a.fecha_documento) LIMIT 1), 'N') AS flag_periodo_cerrado FROM (" &
+                           Cartera & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & ") a ORDER BY a.fecha_documento DESC, a.idtransaccion DESC",
+                           "@ini", FechaIni, "@fin", FechaFin), "ok")
     End Function
 
     ''' <summary>Documents sold on credit, with the collections of the period to account for.</summary>

@@ -82,19 +82,19 @@ Public Class Voucher_BL
         Return CInt(Val(If(Datos.Escalar("SELECT idauditoria FROM voucher WHERE idvoucher = @id", "@id", CInt(Val(If(IdVoucher, 0)))), 0)))
     End Function
 
-    ''' <summary>The voucher's number as shown: book-month-number (e.g. IN-03-000012); "" when there is none.</summary>
-    Public Shared Function Obtener_Voucher(ByVal IdVoucher As Object) As String
-        Return CStr(If(Datos.Escalar("SELECT codigo_libro || '-' || RIGHT('0' || CAST(mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(voucher AS varchar(6)), 6) " &
-                                     "FROM voucher WHERE idvoucher = @id", "@id", CInt(Val(If(IdVoucher, 0)))), ""))
+    ''' <summary>The voucher's number within its book and month (the callers format it); 0 when there is none.</summary>
+    Public Shared Function Obtener_Voucher(ByVal IdVoucher As Object) As Integer
+        Return CInt(If(Datos.Escalar("SELECT voucher FROM voucher WHERE idvoucher = @id", "@id", CInt(Val(If(IdVoucher, 0)))), 0))
     End Function
 
-    ''' <summary>Vouchers of the month and book with their debit totals.</summary>
+    ''' <summary>Vouchers of the month and book with their debit, credit and balance totals.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal Anio As Object, ByVal Mes As Object, ByVal Codigo_Libro As Object) As DataTable
         Return Datos.Tabla("SELECT a.idvoucher, a.anio, a.mes, a.codigo_libro, a.voucher, a.fecha, a.glosa, a.tipo_cambio, a.moneda AS mon, a.codigo_moneda, a.anulado, " &
             "a.flag_automatico, a.asiento_descuadrado, a.codigo_estado, CASE WHEN a.anulado = 'S' THEN 'ANULADO' ELSE 'ACTIVO' END AS estado, a.idauditoria, " &
-            "(SELECT COALESCE(SUM(d.importe_soles), 0) FROM voucher_detalle d WHERE d.idvoucher = a.idvoucher AND d.dh = 'D') AS importe_soles, " &
-            "(SELECT COALESCE(SUM(d.importe_dolares), 0) FROM voucher_detalle d WHERE d.idvoucher = a.idvoucher AND d.dh = 'D') AS importe_dolares " &
-            "FROM voucher a WHERE a.anio = @a AND a.mes = @m AND (a.codigo_libro = @l OR COALESCE(@l, '') = '') ORDER BY a.voucher",
+            "t.debe_soles, t.haber_soles, t.debe_soles - t.haber_soles AS saldo_soles, t.debe_dolares, t.haber_dolares, t.debe_dolares - t.haber_dolares AS saldo_dolares " &
+            "FROM voucher a CROSS JOIN LATERAL (SELECT COALESCE(SUM(CASE WHEN d.dh = 'D' THEN d.importe_soles END), 0) AS debe_soles, " &
+            "COALESCE(SUM(CASE WHEN d.dh = 'H' THEN d.importe_soles END), 0) AS haber_soles, COALESCE(SUM(CASE WHEN d.dh = 'D' THEN d.importe_dolares END), 0) AS debe_dolares, " &
+            "COALESCE(SUM(CASE WHEN d.dh = 'H' THEN d.importe_dolares END), 0) AS haber_dolares FROM voucher_detalle d WHERE d.idvoucher = a.idvoucher) t WHERE a.anio = @a AND a.mes = @m AND (a.codigo_libro = @l OR COALESCE(@l, '') = '') ORDER BY a.voucher",
             "@a", CInt(Val(If(Anio, 0))), "@m", CInt(Val(If(Mes, 0))), "@l", If(Codigo_Libro Is Nothing, "", CStr(Codigo_Libro)))
     End Function
 

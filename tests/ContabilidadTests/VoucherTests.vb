@@ -22,12 +22,12 @@ Public Class VoucherTests
 
         Dim fila = Voucher_BL.Listar_Todos_Cabecera(2026, 3, "DI").Select("idvoucher=" & id)(0)
         Assert.Equal("N", fila("asiento_descuadrado"))
-        Assert.Equal(100D, CDec(fila("importe_soles")))
+        Assert.Equal(100D, CDec(fila("debe_soles")))
         Assert.Equal(BE.Voucher, CInt(fila("voucher")))
         Dim lineas = Voucher_BL.Listar_Todos_Detalles(id, "a.secuencia=ISNULL(a.secuencia_origen,0)")
         Assert.Equal({"6361", "1041"}, lineas.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("cuenta"))))
         Assert.Equal("SERVICIOS BASICOS", lineas.Rows(0)("cuenta_nombre"))
-        Assert.Equal("DI-03-" & Format(BE.Voucher, "000000"), Voucher_BL.Obtener_Voucher(id))
+        Assert.Equal(Format(BE.Voucher, "0000"), Voucher_BL.Obtener_Voucher(id).ToString("0000"))
     End Sub
 
     <Fact>
