@@ -3,13 +3,13 @@
 Public Class Cuenta_Banco_BL
 
     ' The joined names come from subqueries under names of their own, so that the given filters may name a's columns unqualified.
-    Friend Const Consulta As String = "SELECT a.*, b.banco, s.sucursal, m.moneda, a.codigo_banco || '-' || a.cuenta_banco AS indice, " &
+    Friend Const Consulta As String = "SELECT a.*, b.banco, s.sucursal, m.moneda, CAST(ROW_NUMBER() OVER (ORDER BY a.codigo_banco, a.cuenta_banco) AS int) AS indice, " &
         "b.banco || ' - ' || a.cuenta_banco || ' - ' || COALESCE(a.descripcion, '') AS banco_cuenta FROM cuenta_banco a " &
         "LEFT JOIN (SELECT codigo_banco AS cb_banco, descripcion AS banco FROM caja_banco) b ON b.cb_banco = a.codigo_banco " &
         "LEFT JOIN (SELECT idsucursal AS cb_sucursal, sucursal FROM m_sucursales) s ON s.cb_sucursal = a.idsucursal " &
         "LEFT JOIN (SELECT codigo_moneda AS cb_moneda, abreviado AS moneda FROM moneda) m ON m.cb_moneda = a.codigo_moneda WHERE "
 
-    ''' <summary>Active accounts meeting the given SQL filter (a: cuenta_banco), with indice (codigo_banco-cuenta_banco) for the lookups.</summary>
+    ''' <summary>Active accounts meeting the given SQL filter (a: cuenta_banco), with indice (the row's place, 1..n, in that order) for the lookups.</summary>
     Public Shared Function Lista_CB(ByVal Filtro As String) As DataTable
         Return Datos.Tabla(Consulta & "a.codigo_estado = '01'" & Datos.Filtro(Filtro) & " ORDER BY a.codigo_banco, a.cuenta_banco")
     End Function

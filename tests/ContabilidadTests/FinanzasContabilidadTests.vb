@@ -1,0 +1,58 @@
+''' <summary>What the finance and accounting screens read from the business layer: the vouchers list and edit (Tran_Voucher,
+''' Tran_Voucher_Edit), the posting of sales (ContabilizarVentas) and the accounting destination of a cost centre
+''' (Man_Centro_Costo_Contable_Edit).</summary>
+Public Class FinanzasContabilidadTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    <Fact>
+    Public Sub Lista_de_vouchers_da_debe_haber_y_saldo_y_el_numero_que_el_titulo_formatea()
+        Dim BE As New Voucher_BE With {.Anio = 2026, .Mes = 8, .Codigo_Libro = "DI", .Fecha = New Date(2026, 8, 3), .Glosa = "DOS LINEAS", .Tipo_Cambio = 3.75D,
+                                       .Codigo_Moneda = "01", .Moneda = "S", .Flag_Automatico = "N",
+                                       .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("6361", "D", 80D), VoucherTests.Linea("1041", "H", 80D)}}
+        Dim id = Voucher_BL.Nuevo(BE)
+
+        Dim fila = Voucher_BL.Listar_Todos_Cabecera(2026, 8, "DI").Select("idvoucher=" & id)(0)
+        Assert.Equal(80D, CDec(fila("debe_soles")))
+        Assert.Equal(80D, CDec(fila("haber_soles")))
+        Assert.Equal(0D, CDec(fila("saldo_soles")))
+        Assert.Equal(CDec(fila("debe_dolares")), CDec(fila("haber_dolares")))
+        Assert.Equal(BE.Voucher.ToString("0000"), Voucher_BL.Obtener_Voucher(id).ToString("0000"))
+        Assert.Equal("N", Libro_Contable_BL.Lista_CB(False).Select("codigo_libro='DI'")(0)("flag_noextorno"))
+    End Sub
+
+    <Fact>
+    Public Sub Ventas_por_contabilizar_llegan_sin_marcar_y_con_su_periodo()
+        Dim ventas = Documento_Transaccion_BL.Listar_Todos_Cabecera(New Date(2000, 1, 1), New Date(2100, 1, 1), "c.flag_venta='S'")
+        Assert.Equal(GetType(Boolean), ventas.Columns("ok").DataType)
+        Assert.NotEmpty(ventas.Rows)
+        Dim doc = ventas.Rows(0)
+        Dim fecha = CDate(doc("fecha_documento"))
+        Assert.Equal(Libro_Contable_Cierre_Anio_BL.Obtener_Periodo_Cerrado(fecha.Year, fecha.Month, "VE"), doc("flag_periodo_cerrado"))
+        Assert.Equal("VE", Libro_Contable_BL.Obtener_Detalles("REGISTRO DE VENTAS").Codigo_Libro)
+    End Sub
+
+    <Fact>
+    Public Sub Destino_contable_del_centro_de_costo_se_graba_y_se_corrige()
+        Dim plan = 900000 + New Random().Next(1, 99999)
+        Dim BE As New Centro_Costo_BE.DetalleBE.DetalleDestinoContableBE With {.IdCC = 1, .Centro_Costo = "0101", .IdPlanContable = plan, .Debe_Auto = "6361", .Haber_Auto = "7911"}
+        Assert.True(Centro_Costo_BL.Grabar_Destino_Contable(BE))
+        Dim leido = Centro_Costo_BL.Obtener_Detalles_Destino_Contable(1, "0101", plan)
+        Assert.Equal("7911", leido.Haber_Auto)
+        Assert.Equal("01", leido.Codigo_Estado)
+
+        leido.Haber_Auto = "1041"
+        Assert.True(Centro_Costo_BL.Grabar_Destino_Contable(leido))
+        Assert.Equal("1041", Centro_Costo_BL.Obtener_Detalles_Destino_Contable(1, "0101", plan).Haber_Auto)
+    End Sub
+
+    <Fact>
+    Public Sub Cuentas_de_banco_se_numeran_para_las_listas_que_eligen_la_primera()
+        Dim cuentas = Cuenta_Banco_BL.Lista_CB("")
+        Assert.Equal(Enumerable.Range(1, cuentas.Rows.Count), cuentas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("indice"))))
+        Assert.Equal(cuentas.Rows(0)("cuenta_banco"), cuentas.Select("indice='" & 1 & "'")(0)("cuenta_banco"))
+    End Sub
+
+End Class
