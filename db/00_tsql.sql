@@ -81,6 +81,10 @@ CREATE FUNCTION public.convert_style(v timestamp, fmt text) RETURNS text LANGUAG
 CREATE FUNCTION public.convert_style(v text, fmt text) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT v $$;
 CREATE FUNCTION public.convert_style(v numeric, fmt text) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT v::text $$;
 
+-- CONVERT(int, x) / CAST(x AS int) (the stand-in wraps x): a blank text is 0, as T-SQL converts it; other values as they are.
+CREATE FUNCTION public.int_arg(v text) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT CASE WHEN btrim(v) = '' THEN '0' ELSE v END $$;
+CREATE FUNCTION public.int_arg(v anyelement) RETURNS anyelement LANGUAGE sql IMMUTABLE AS $$ SELECT v $$;
+
 -- A date as text (CONVERT(char(10), d, 23)) compared with a date or datetime, as T-SQL converts it.
 DO $$
 DECLARE op text; fn text; t text;

@@ -23,3 +23,6 @@ CREATE TABLE torberio_queue.QUEUE_MQ (
 );
 CREATE INDEX QUEUE_MQ_IDHASH ON torberio_queue.QUEUE_MQ (IDHASH);
 CREATE INDEX QUEUE_MQ_IDORDER ON torberio_queue.QUEUE_MQ (IDORDER, queue);
+
+-- The trays' state of a processed message (the screens show the estado's name).
+INSERT INTO mb_demo.estado (codigo_estado, estado, abreviado, id_color) VALUES ('42', 'PROCESADO', 'PRC', -5374161) ON CONFLICT (codigo_estado) DO NOTHING;

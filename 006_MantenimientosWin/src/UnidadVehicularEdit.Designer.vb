@@ -98,8 +98,11 @@ Partial Class UnidadVehicularEdit
         Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
         Me.barDockControlTop.Size = New System.Drawing.Size(420, 40)
         Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Size = New System.Drawing.Size(420, 0)
         Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 252)
         Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 252)
         '
         'PanelControl1
         '

@@ -1,6 +1,7 @@
 using System;
 using System.Collections.Generic;
 using System.Configuration;
+using System.Data.SqlClient;
 using System.Globalization;
 using Newtonsoft.Json.Linq;
 using TelviZo.BusinessEntities;
@@ -11,7 +12,8 @@ namespace RabbitMQ
     /// <summary>
     /// Loads into this company's data what the trays took from QUEUE_MQ: a transfer guide with its stock
     /// receipt (guias_slx / parte_entrada_slx, Kardex_BE as EnviarColaMQ.sendQueue sent them), and an
-    /// online store's order (eco_shopify.*.pedidos_down, the store's order JSON) as a Pedidos_BE.
+    /// online store's order (eco_shopify.*.pedidos_down, the store's order JSON, with line_items) as a Pedidos_BE
+    /// of the store its queue row names.
     /// </summary>
     public class CargarDataSoluFlexMQ
     {
@@ -24,6 +26,8 @@ namespace RabbitMQ
         public void CargarDataPedidosEC(string txt)
         {
             var o = JObject.Parse(txt.Replace("&nbsp;", " "));
+            if (o["line_items"] == null)
+                throw new Exception("El mensaje no es un pedido de la tienda en línea");
             var cliente = o["customer"] ?? new JObject();
             var envio = o["shipping_address"] ?? new JObject();
             decimal total = Num(o["total_price"]), impuesto = Num(o["total_tax"]);
@@ -32,6 +36,7 @@ namespace RabbitMQ
                 IDEMPRESA = Entero(ConfigurationManager.AppSettings["idempresa"]),
                 IDSUCURSAL = Entero(ConfigurationManager.AppSettings["idsucursal"]),
                 FECHA = (DateTime?)o["created_at"] ?? DateTime.Now,
+                IDECOMMERCE = Tienda(txt),
                 IDORDER = (int?)o["order_number"] ?? 0,
                 ORDEN_CLIENTE = (string)o["name"],
                 CODIGO_MONEDA = (string)o["currency"] == "PEN" ? "01" : "02",
@@ -72,6 +77,18 @@ namespace RabbitMQ
         {
             var o = JObject.Parse(txt);
             return o["data"] ?? o;
+        }
+
+        /// <summary>The store of the order: IDECOMMERCE of the QUEUE_MQ row that DescargarColaMQPedidosEC stored with this text.</summary>
+        static int Tienda(string txt)
+        {
+            using (var cn = new SqlConnection(General.ConexionMQ()))
+            using (var cmd = new SqlCommand("SELECT TOP 1 IDECOMMERCE FROM QUEUE_MQ WHERE IDHASH = @IDHASH AND idqueue = '1' ORDER BY secuencial DESC", cn))
+            {
+                cmd.Parameters.AddWithValue("@IDHASH", DescargarColaMQPedidosEC.Hash(txt));
+                cn.Open();
+                return Entero(Convert.ToString(cmd.ExecuteScalar()));
+            }
         }
 
         static decimal Num(JToken t) => t == null ? 0 : decimal.Parse((string)t, CultureInfo.InvariantCulture);

@@ -46,9 +46,7 @@ namespace RabbitMQ
         {
             var pedido = JObject.Parse(cadena);
             string[] partes = nombrecola.Split('.');
-            string hash;
-            using (var md5 = MD5.Create())
-                hash = BitConverter.ToString(md5.ComputeHash(Encoding.UTF8.GetBytes(cadena))).Replace("-", "").ToLowerInvariant();
+            string hash = Hash(cadena);
             using (var connection = new SqlConnection(Conexion))
             {
                 connection.Open();
@@ -62,6 +60,13 @@ namespace RabbitMQ
                 cmd.Parameters.AddWithValue("@IDHASH", hash);
                 cmd.ExecuteNonQuery();
             }
+        }
+
+        /// <summary>IDHASH of a stored order: the MD5 of its text, in lower-case hex.</summary>
+        internal static string Hash(string cadena)
+        {
+            using (var md5 = MD5.Create())
+                return BitConverter.ToString(md5.ComputeHash(Encoding.UTF8.GetBytes(cadena))).Replace("-", "").ToLowerInvariant();
         }
     }
 }

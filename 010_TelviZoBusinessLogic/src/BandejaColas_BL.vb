@@ -20,9 +20,10 @@ Public Class BandejaColas_BL
                            "AND ((CAST(@q AS varchar(150)) IS NULL AND a.tipo = '3') OR a.queue = @q) ORDER BY a.secuencial", "@q", If(String.IsNullOrEmpty(Queue), Nothing, Queue))
     End Function
 
-    ''' <summary>Names of the queues with downloaded rows still pending.</summary>
+    ''' <summary>Names of the online stores' order queues (eco_shopify.*, eco_vtex.*) with downloaded rows still pending.</summary>
     Public Shared Function Listar_Nombres_Colas_Activas() As DataTable
-        Return Datos.Tabla("SELECT DISTINCT a.queue FROM torberio_queue.dbo.QUEUE_MQ a WHERE a.idqueue = '1' AND a.estado = '09' ORDER BY a.queue")
+        Return Datos.Tabla("SELECT DISTINCT a.queue FROM torberio_queue.dbo.QUEUE_MQ a WHERE a.idqueue = '1' AND a.estado = '09' " &
+                           "AND (a.queue LIKE '%eco_shopify%' OR a.queue LIKE '%eco_vtex%') ORDER BY a.queue")
     End Function
 
     ''' <summary>Already processed rows (estado '42') that meet the given SQL filter: an order already loaded.</summary>

@@ -1,14 +1,16 @@
-''' <summary>Help desk tickets (incidente_ticket): opened by a store (emision), accepted by the technician (aceptacion),
-''' finished by the technician (fin tecnico: closed, '12'), annulled ('05') or deleted while no expense settlement holds them.</summary>
+''' <summary>Help desk tickets (incidente_ticket): opened by a store (emision, '06'), accepted by the technician (aceptacion, '04'),
+''' finished by the technician (fin tecnico, '10'), closed by the store's conformity ('07'), annulled ('05') or deleted while no
+''' expense settlement holds them. ESTADO is the state's code, TIPO_ESTADO its name (the help desk's own); FECHA_FIN_TECNICO is 1900-01-01 while there is none.</summary>
 Public Class IncidenteTicket_BL
 
     Private Const Consulta As String = "SELECT a.ticket AS ""TICKET"", emp.empresa AS ""EMPRESA"", s.sucursal AS ""SUCURSAL"", su.idzona AS ""ZONA"", a.grupo AS ""GRUPO"", " &
         "p.persona AS ""EMPLEADO"", i.tipo_incidente AS ""TIPO_INCIDENTE"", a.fecha_emision AS ""FECHA_EMISION"", a.descripcion_fecha_emision AS ""DESCRIPCION_FECHA_EMISION"", " &
         "a.fecha_aceptacion_solic AS ""FECHA_ACEPTACION_SOLIC"", a.descripcion_aceptacion_solic AS ""DESCRIPCION_ACEPTACION_SOLIC"", a.fecha_estimada_fin AS ""FECHA_ESTIMADA_FIN"", " &
-        "a.fecha_fin_tecnico AS ""FECHA_FIN_TECNICO"", a.descripcion_fin_tecnico AS ""DESCRIPCION_FIN_TECNICO"", e.estado AS ""ESTADO"", a.codigo_estado AS ""TIPO_ESTADO"", " &
+        "COALESCE(a.fecha_fin_tecnico, '1900-01-01') AS ""FECHA_FIN_TECNICO"", a.descripcion_fin_tecnico AS ""DESCRIPCION_FIN_TECNICO"", a.codigo_estado AS ""ESTADO"", CASE a.codigo_estado WHEN '06' THEN 'EMITIDO' WHEN '04' THEN 'ACEPTADO' " &
+        "WHEN '10' THEN 'ATENDIDO' WHEN '07' THEN 'CONFORME' WHEN '05' THEN 'ANULADO' END AS ""TIPO_ESTADO"", " &
         "a.idliquidacion, a.idauditoria AS ""IDAUDITORIA"" FROM incidente_ticket a LEFT JOIN empresa emp ON emp.idempresa = a.idempresa " &
         "LEFT JOIN m_sucursales s ON s.idsucursal = a.idsucursal LEFT JOIN sucursales_ubicacion su ON su.idsucursal = a.idsucursal LEFT JOIN persona p ON p.idpersona = a.idpersona " &
-        "LEFT JOIN incidentes i ON i.idincidentes = a.idincidentes LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
+        "LEFT JOIN incidentes i ON i.idincidentes = a.idincidentes " &
         "WHERE CAST(a.fecha_emision AS date) BETWEEN CAST(@fi AS date) AND CAST(@ff AS date)"
 
     ''' <summary>Tickets of every store opened in the dates.</summary>
@@ -25,19 +27,24 @@ Public Class IncidenteTicket_BL
     Public Shared Function Nuevo(ByVal IdIncidentes As Integer, ByVal IdPersona As Integer, ByVal Grupo As String, ByVal Descripcion As String) As Integer
         Return Datos.Insertar("INSERT INTO incidente_ticket (idempresa, idsucursal, idincidentes, idpersona, grupo, fecha_emision, descripcion_fecha_emision, fecha_estimada_fin, " &
             "usuario_creacion, codigo_estado, idauditoria) VALUES (@e, @s, @i, @p, @g, CURRENT_TIMESTAMP, @d, CURRENT_TIMESTAMP + (SELECT COALESCE(MAX(dias_estimados), 0) " &
-            "FROM incidentes WHERE idincidentes = @i) * INTERVAL '1 day', @u, '01', @aud)", "@e", Datos.IdEmpresa(), "@s", Datos.IdSucursal(), "@i", IdIncidentes,
+            "FROM incidentes WHERE idincidentes = @i) * INTERVAL '1 day', @u, '06', @aud)", "@e", Datos.IdEmpresa(), "@s", Datos.IdSucursal(), "@i", IdIncidentes,
             "@p", IdPersona, "@g", Grupo, "@d", Descripcion, "@u", Datos.Usuario(), "@aud", Datos.Auditar(0, "CREACION"))
     End Function
 
-    ''' <summary>The technician accepts the open ticket ('01' to '02') or, once accepted, finishes it ('02' to '12'); False when
+    ''' <summary>The technician accepts the open ticket ('06' to '04') or, once accepted, finishes it ('04' to '10'); False when
     ''' the ticket is not in the state the step needs.</summary>
     Public Shared Function Atender(ByVal Ticket As Integer, ByVal Descripcion As String) As Boolean
-        Return Datos.Ejecutar("UPDATE incidente_ticket SET fecha_aceptacion_solic = CASE WHEN codigo_estado = '01' THEN CURRENT_TIMESTAMP ELSE fecha_aceptacion_solic END, " &
-            "descripcion_aceptacion_solic = CASE WHEN codigo_estado = '01' THEN @d ELSE descripcion_aceptacion_solic END, " &
-            "fecha_fin_tecnico = CASE WHEN codigo_estado = '02' THEN CURRENT_TIMESTAMP ELSE fecha_fin_tecnico END, " &
-            "descripcion_fin_tecnico = CASE WHEN codigo_estado = '02' THEN @d ELSE descripcion_fin_tecnico END, tec_responsable = COALESCE(tec_responsable, @u), " &
-            "codigo_estado = CASE WHEN codigo_estado = '01' THEN '02' ELSE '12' END WHERE ticket = @t AND codigo_estado IN ('01', '02')",
+        Return Datos.Ejecutar("UPDATE incidente_ticket SET fecha_aceptacion_solic = CASE WHEN codigo_estado = '06' THEN CURRENT_TIMESTAMP ELSE fecha_aceptacion_solic END, " &
+            "descripcion_aceptacion_solic = CASE WHEN codigo_estado = '06' THEN @d ELSE descripcion_aceptacion_solic END, " &
+            "fecha_fin_tecnico = CASE WHEN codigo_estado = '04' THEN CURRENT_TIMESTAMP ELSE fecha_fin_tecnico END, " &
+            "descripcion_fin_tecnico = CASE WHEN codigo_estado = '04' THEN @d ELSE descripcion_fin_tecnico END, tec_responsable = COALESCE(tec_responsable, @u), " &
+            "codigo_estado = CASE WHEN codigo_estado = '06' THEN '04' ELSE '10' END WHERE ticket = @t AND codigo_estado IN ('06', '04')",
             "@d", Descripcion, "@u", Datos.Usuario(), "@t", Ticket) > 0
+    End Function
+
+    ''' <summary>The store's conformity with the technician's work closes the ticket ('10' to '07'); False when it is not finished.</summary>
+    Public Shared Function Conformidad(ByVal Ticket As Integer) As Boolean
+        Return Datos.Ejecutar("UPDATE incidente_ticket SET codigo_estado = '07' WHERE ticket = @t AND codigo_estado = '10'", "@t", Ticket) > 0
     End Function
 
     Public Shared Function Anula(ByVal Ticket As Integer, ByVal IdAuditoria As Integer) As Boolean

@@ -2,11 +2,14 @@
 ''' range of numbers) are filed where (warehouse, zone, area, row, place), who registered and who is responsible.</summary>
 Public Class RegistroDocumentos_BL
 
-    ''' <summary>Every filing not deleted, with its area.</summary>
+    ''' <summary>Every filing not deleted, with its area and the names of its place (warehouse, zone, area, row, location).</summary>
     Public Function traerTodoDocumentoRegistro() As DataTable
         Return Datos.Tabla("SELECT r.idarchivo, r.idarea, a.area, r.fecha_registro, r.fecha_vencimiento, r.glosa, r.usuario_registro, r.usuario_responsable, r.idubicacion_almacen, " &
-                           "r.idubicacion_zona, r.idubicacion_area, r.idubicacion_fila, r.idubicacion FROM registro_documentos r LEFT JOIN area a ON a.idarea = r.idarea " &
-                           "WHERE r.codigo_estado <> '05' ORDER BY r.fecha_registro DESC")
+                           "r.idubicacion_zona, r.idubicacion_area, r.idubicacion_fila, r.idubicacion, r.codigo_estado, ua.ubicacion_almacen, uz.ubicacion_zona, uar.ubicacion_area, uf.ubicacion_fila, u.ubicacion " &
+                           "FROM registro_documentos r LEFT JOIN area a ON a.idarea = r.idarea " &
+                           "LEFT JOIN archivo_ubicacion_almacen ua ON ua.idubicacion_almacen = r.idubicacion_almacen LEFT JOIN archivo_ubicacion_zona uz ON uz.idubicacion_zona = r.idubicacion_zona " &
+                           "LEFT JOIN archivo_ubicacion_area uar ON uar.idubicacion_area = r.idubicacion_area LEFT JOIN archivo_ubicacion_fila uf ON uf.idubicacion_fila = r.idubicacion_fila " &
+                           "LEFT JOIN archivo_ubicacion u ON u.idubicacion = r.idubicacion WHERE r.codigo_estado <> '05' ORDER BY r.fecha_registro DESC")
     End Function
 
     Public Function traerRegistroDocumentoPoriD(ByVal Id As Object) As RegistroDocumentos_BE

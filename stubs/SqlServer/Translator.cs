@@ -1,7 +1,7 @@
 // Stand-in for Microsoft SQL Server: turns the T-SQL the program sends into PostgreSQL text.
 // Covers the forms its SQL uses: [names], db.dbo.table, db..table and dbo.table, WITH (NOLOCK),
 // N'..', 0x.. binary literals, TOP n / TOP (n), ISNULL, IIF, CONVERT (with date styles), CAST
-// types, COUNT as int, DATEADD/DATEDIFF/DATEPART parts, LEN, DATALENGTH, NEWID, DB_NAME, OBJECT_ID,
+// types ('' to int is 0), COUNT as int, DATEADD/DATEDIFF/DATEPART parts, LEN, DATALENGTH, NEWID, DB_NAME, OBJECT_ID,
 // @parameters, @@IDENTITY, several statements in one batch (with or without ';'),
 // IF [NOT] EXISTS .. BEGIN .. END ELSE, BEGIN TRAN/COMMIT/ROLLBACK, USE, SET NOCOUNT,
 // DECLARE/SET @variable, EXEC procedure, UPDATE a SET a.x = .. FROM t a [INNER JOIN ..],
@@ -643,11 +643,21 @@ static class Translator
                         if (pgType.StartsWith("timestamp") || pgType == "date")
                             return Join("CAST(to_timestamp((", a[1], $")::text, '{fmt}') AS ", type, ")");
                     }
-                    return Join("CAST(", a[1], " AS ", type, ")");
+                    return Join(IntType(pgType) ? "CAST(int_arg(" : "CAST(", a[1], IntType(pgType) ? ") AS " : " AS ", type, ")");
+                }
+            case "CAST" when a.Count == 1:
+                {
+                    // CAST('' AS int): T-SQL gives 0 (int_arg, db/00_tsql.sql, turns a blank text into '0').
+                    int k = a[0].FindLastIndex(t => t.Is("AS"));
+                    var type = k < 0 ? null : a[0].Skip(k + 1).Where(t => t.Kind != K.Ws).ToList();
+                    if (type == null || type.Count != 1 || !IntType(type[0].Text.ToLowerInvariant())) return null;
+                    return Join("CAST(int_arg(", a[0].GetRange(0, k), ") AS ", TypeName(type), ")");
                 }
             default: return null;
         }
     }
+
+    static bool IntType(string pgType) => pgType is "int" or "integer" or "bigint" or "smallint" or "tinyint";
 
     static List<Tok> Untyped(List<Tok> arg)
     {

@@ -18,10 +18,12 @@ Public Class ColasYPlantillasTests
     <Fact>
     Public Sub Bandeja_lista_procesa_y_reenvia()
         Dim orden = CStr(Now.Ticks)
-        Dim sec = Mensaje("1", "pedidos_down_prueba", orden)
-        Assert.Single(BandejaColas_BL.Listar_Nombres_Colas_Activas().Select("queue = 'pedidos_down_prueba'"))
-        Dim filtro = "[QUEUE]='pedidos_down_prueba' and IDECOMMERCE='T1' and IDORDER='" & orden & "' "
-        Dim TB = BandejaColas_BL.Listar_Todos(" top 10 ", 1, " a.estado='09' and a.idqueue=1 and [queue]='pedidos_down_prueba' and [group] is null ", " secuencial asc")
+        Dim sec = Mensaje("1", "eco_shopify.prueba.pedidos_down", orden)
+        Mensaje("1", "pedidos_down_prueba", orden & "0")
+        ' The online stores' order trays list only the stores' queues.
+        Assert.Equal({"eco_shopify.prueba.pedidos_down"}, BandejaColas_BL.Listar_Nombres_Colas_Activas().Select("queue like '*prueba*'").Select(Function(r) CStr(r("queue"))))
+        Dim filtro = "[QUEUE]='eco_shopify.prueba.pedidos_down' and IDECOMMERCE='T1' and IDORDER='" & orden & "' "
+        Dim TB = BandejaColas_BL.Listar_Todos(" top 10 ", 1, " a.estado='09' and a.idqueue=1 and [queue]='eco_shopify.prueba.pedidos_down' and [group] is null ", " secuencial asc")
         Assert.Single(TB.Select("secuencial = " & sec))
         Assert.Empty(BandejaColas_BL.Existe(filtro).Rows)
         BandejaColas_BL.Actualizar(sec, "42", "1")
