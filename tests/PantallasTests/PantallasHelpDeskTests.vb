@@ -1,0 +1,42 @@
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+Imports TelviZo.BusinessLogic
+
+''' <summary>A help desk ticket carried through its edit dialog as the list (Man_Incidente_Ticket, module 30 of the menu) opens it.</summary>
+Public Class PantallasHelpDeskTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    ''' <summary>The dialog as the list's Editar (or Conformidad) prepares it from the ticket's row; Grabar, as the button does.</summary>
+    Private Shared Sub Grabar(ByVal Ticket As Integer, ByVal Atencion As String, ByVal Conformidad As Boolean)
+        Dim TB = IncidenteTicket_BL.Listar_IncidenteTicket_POS(Today, Today)
+        Using dialogo As New Man_Incidente_Ticket_Edit With {.Id_Registro = Ticket, .Idmodulo = 30, .From_Aprob_Tecnico = "0", .TBTicket = TB,
+                .From_Conformidad = If(Conformidad, "1", "0"), .Activo = Conformidad,
+                .Realizado = Year(CDate(TB.Select("TICKET = " & Ticket)(0)("FECHA_FIN_TECNICO"))) <> 1900}
+            dialogo.Show()
+            Ctl(dialogo, "memAtencion").EditValue = Atencion
+            dialogo.Grabar()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TicketSeAtiendeYCierraConLaConformidad()
+        Using mdi As New Form With {.IsMdiContainer = True}, lista As New Man_Incidente_Ticket With {.Idmodulo = 30}
+            mdi.Show()
+            lista.MdiParent = mdi
+            lista.Show()
+            Dim ticket = IncidenteTicket_BL.Nuevo(1, 0, "SOPORTE", "El lector no lee")
+            Grabar(ticket, "", True)     ' no conformity before the technician is done
+            Grabar(ticket, "Se revisa el lector", False)
+            Grabar(ticket, "Lector cambiado", False)
+            Grabar(ticket, "", True)
+            lista.Actualizar()
+            Dim fila = DirectCast(Ctl(lista, "gcPrincipal").DataSource, DataTable).Select("TICKET = " & ticket)(0)
+            Assert.Equal({"07", "CONFORME", "Lector cambiado"}, {fila("ESTADO"), fila("TIPO_ESTADO"), fila("DESCRIPCION_FIN_TECNICO")})
+            Assert.Equal(Today, CDate(fila("FECHA_FIN_TECNICO")).Date)
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,50 @@
+using System;
+using System.Data.SqlClient;
+using RabbitMQ;
+using TelviZo.BusinessEntities;
+using Xunit;
+using static RabbitMQTests.Servicios;
+
+namespace RabbitMQTests
+{
+    /// <summary>An online store's order as the tray Bandeja Pedidos EC loads it from QUEUE_MQ (CargarDataPedidosEC), with the
+    /// business layer set up as the program's start does.</summary>
+    public class PedidosTiendaTests
+    {
+        static PedidosTiendaTests()
+        {
+            AjustesEscribibles.Instalar();
+            General.CredencialSistema = (General.eCredencial)Enum.Parse(typeof(General.eCredencial), Ajuste("CredencialSistema"));
+        }
+
+        static object Pedido(string numero, string columna)
+        {
+            using (var cn = new SqlConnection(General.Conexion()))
+            using (var cmd = new SqlCommand("SELECT " + columna + " FROM pedido WHERE idorder = @o ORDER BY idpedido DESC", cn))
+            {
+                cmd.Parameters.AddWithValue("@o", int.Parse(numero));
+                cn.Open();
+                return cmd.ExecuteScalar();
+            }
+        }
+
+        [Fact]
+        public void PedidoDeLaTiendaGuardaSuTiendaYOtroMensajeNoEsPedido()
+        {
+            string numero = (DateTime.Now.Ticks % 100000000).ToString();
+            string pedido = "{\"order_number\":" + numero + ",\"name\":\"#" + numero + "\",\"currency\":\"USD\",\"total_price\":\"11.80\",\"total_tax\":\"1.80\"," +
+                            "\"line_items\":[{\"sku\":\"P001\",\"title\":\"CUADERNO\",\"quantity\":2,\"price\":\"5.00\"}]}";
+            new DescargarColaMQPedidosEC().Nuevo(pedido, "eco_shopify.77.pedidos_down", ConexionMQ, "CAJA-01");
+
+            new CargarDataSoluFlexMQ().CargarDataPedidosEC(pedido);
+            TelviZo.BusinessLogic.BandejaColas_BL.Actualizar(Filas("eco_shopify.77.pedidos_down", numero).Rows[0]["secuencial"], "42", "1"); // as the tray marks it
+            Assert.Equal(77, Convert.ToInt32(Pedido(numero, "idecommerce")));
+            Assert.Equal(11.80m, Convert.ToDecimal(Pedido(numero, "importe_total")));
+
+            // A pedidos_down message (fields by position, no line_items) is not a store's order.
+            string otro = (DateTime.Now.Ticks % 100000000 + 1).ToString();
+            Assert.ThrowsAny<Exception>(() => new CargarDataSoluFlexMQ().CargarDataPedidosEC("{\"c1\":3,\"order_number\":" + otro + ",\"fin\":1}"));
+            Assert.Null(Pedido(otro, "idpedido"));
+        }
+    }
+}

@@ -1,0 +1,54 @@
+''' <summary>The document archive's list (RegistroDocumentos) and the B2B data mart (DMTXD_B2B): the columns their grids bind.</summary>
+Public Class ArchivoYVentasBITests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    Private Shared Function Valor(ByVal Sql As String, ParamArray Valores() As Object) As Object
+        Using cn As New SqlClient.SqlConnection(General.Conexion()), cmd As New SqlClient.SqlCommand(Sql, cn)
+            For i = 0 To Valores.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(Valores(i)), Valores(i + 1))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub Archivo_lista_los_nombres_de_su_ubicacion()
+        Dim marca = "T" & (Now.Ticks Mod 100000000)
+        Dim BE As New RegistroDocumentos_BE With {.IdArea = 0, .Usuario_Registro = "ADMIN", .Usuario_Responsable = "ADMIN", .Fecha_Registro = Now, .Fecha_Vencimiento = Now.AddYears(5), .glosa = marca,
+            .IdUbicacion_Almacen = CInt(Valor("INSERT INTO archivo_ubicacion_almacen (ubicacion_almacen) VALUES (@n) RETURNING idubicacion_almacen", "@n", "ALMACEN " & marca)),
+            .IdUbicacion_Zona = CInt(Valor("INSERT INTO archivo_ubicacion_zona (ubicacion_zona) VALUES (@n) RETURNING idubicacion_zona", "@n", "ZONA " & marca)),
+            .IdUbicacion_Area = CInt(Valor("INSERT INTO archivo_ubicacion_area (ubicacion_area) VALUES (@n) RETURNING idubicacion_area", "@n", "AREA " & marca)),
+            .IdUbicacion_fila = CInt(Valor("INSERT INTO archivo_ubicacion_fila (ubicacion_fila) VALUES (@n) RETURNING idubicacion_fila", "@n", "FILA " & marca)),
+            .IdUbicacion = CInt(Valor("INSERT INTO archivo_ubicacion (ubicacion) VALUES (@n) RETURNING idubicacion", "@n", "UBICACION " & marca))}
+        Dim BL As New RegistroDocumentos_BL
+        BL.nuevo(BE, Nothing)
+        Dim fila = BL.traerTodoDocumentoRegistro().Select("idarchivo = " & BE.IdArchivo)(0)
+        Assert.Equal({"ALMACEN ", "ZONA ", "AREA ", "FILA ", "UBICACION "}.Select(Function(n) n & marca),
+                     {"ubicacion_almacen", "ubicacion_zona", "ubicacion_area", "ubicacion_fila", "ubicacion"}.Select(Function(c) CStr(fila(c))))
+        BL.eliminar(BE.IdArchivo)
+    End Sub
+
+    <Fact>
+    Public Sub DataMart_B2B_trae_fecha_venta_neta_y_costo()
+        Dim dia = New Date(2001, 2, 3)
+        Dim id = CInt(Valor("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, importe_total, " &
+                            "codigo_moneda, codigo_estado) VALUES (1, 1, '03', 1, 7, 'B001-7', @f, 59, '01', '12') RETURNING idtransaccion", "@f", dia))
+        Try
+            Valor("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, precio_unitario, importe_subtotal, importe_impuesto, importe_total, " &
+                  "costo_unitario) VALUES (@id, 1, 'B2B-1', 'PRODUCTO B2B', 2, 29.5, 50, 9, 59, 20)", "@id", id)
+            ' As DMTXD_B2B asks: its checked values over the row T1 (3-argument form).
+            Dim fila = VentasBI_BL.DMVentasTXD(dia, dia, " and T1.idtransaccion = " & id).Rows(0)
+            Assert.Equal(dia, CDate(fila("FECHA")))
+            Assert.Equal(50D, CDec(fila("venta_neta_actual")))
+            Assert.Equal(40D, CDec(fila("costo_venta_txd")))
+        Finally
+            Valor("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", id)
+            Valor("DELETE FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)
+        End Try
+    End Sub
+
+End Class
