@@ -192,8 +192,10 @@ namespace DevExpress.XtraEditors
     }
 
     /// <summary>Holds the control a PopupContainerEdit drops down; hidden until then.</summary>
+    /// <summary>The content of a PopupContainerEdit's drop-down: hidden on its form until the editor shows it.</summary>
     public class PopupContainerControl : Panel, ISupportInitialize
     {
+        public PopupContainerControl() { Visible = false; }
         void ISupportInitialize.BeginInit() { }
         void ISupportInitialize.EndInit() { }
         public AppearanceObject Appearance { get; } = new AppearanceObject();

@@ -5,6 +5,7 @@ using System;
 using System.Collections.Generic;
 using System.Drawing;
 using System.IO;
+using System.Linq;
 using System.Windows.Forms;
 using DevExpress.XtraEditors.Controls;
 using DevExpress.XtraEditors.Repository;
@@ -102,8 +103,11 @@ namespace DevExpress.XtraEditors
             int n = buttons.Count;
             if (n == 0) return;
             int cols = Properties.Columns > 0 ? Math.Min(Properties.Columns, n) : n;
-            int rows = (n + cols - 1) / cols;
             var area = Box.ClientSize;
+            // Columns 0 lays the items out by themselves: as many side by side as their captions fit.
+            int need = buttons.Max(b => TextRenderer.MeasureText(b.Text, b.Font).Width) + 24;
+            if (Properties.Columns <= 0) while (cols > 1 && area.Width / cols < need) cols--;
+            int rows = (n + cols - 1) / cols;
             int w = Math.Max(20, area.Width / cols), h = Math.Max(17, area.Height / rows);
             for (int i = 0; i < n; i++)
                 buttons[i].SetBounds(2 + (i % cols) * w, (i / cols) * h + Math.Max(0, (h - 20) / 2), w - 4, Math.Min(h, 20));
