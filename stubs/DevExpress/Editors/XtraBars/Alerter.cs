@@ -39,7 +39,7 @@ namespace DevExpress.XtraBars.Alerter
 
         sealed class AlertForm : Form
         {
-            readonly Timer timer = new Timer();
+            readonly Timer timer = new Timer(), hover = new Timer();
             readonly string hotText;
 
             public AlertForm(AlertControl owner, string caption, string text, string hotTrackedText, Image image)
@@ -61,8 +61,14 @@ namespace DevExpress.XtraBars.Alerter
                 hotText = hotTrackedText;
                 if (!string.IsNullOrEmpty(hotText))
                 {   // As in the control it stands in for, the hot-tracked text shows while the pointer is over the text.
-                    label.MouseEnter += (s, e) => label.Text = hotText;
-                    label.MouseLeave += (s, e) => label.Text = text ?? "";
+                    // The pointer is watched rather than waited for: under Mono a window opened over a modal dialog gets no mouse events.
+                    hover.Interval = 150;
+                    hover.Tick += (s, e) =>
+                    {
+                        string t = label.RectangleToScreen(label.ClientRectangle).Contains(Cursor.Position) ? hotText : text ?? "";
+                        if (label.Text != t) label.Text = t;
+                    };
+                    hover.Start();
                 }
                 timer.Interval = AutoFormDelay;
                 timer.Tick += (s, e) => Close();
@@ -70,7 +76,7 @@ namespace DevExpress.XtraBars.Alerter
             }
 
             protected override bool ShowWithoutActivation => true;
-            protected override void Dispose(bool disposing) { if (disposing) timer.Dispose(); base.Dispose(disposing); }
+            protected override void Dispose(bool disposing) { if (disposing) { timer.Dispose(); hover.Dispose(); } base.Dispose(disposing); }
         }
     }
 }
