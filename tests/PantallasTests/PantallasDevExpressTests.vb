@@ -1,0 +1,99 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraGrid.Views.Grid
+Imports Mantenimientos.Win
+
+''' <summary>Jobs of 006 screens that rest on the DevExpress stand-in (issue 27): a pick in a finder, the bar of a
+''' designer that leaves its dock controls undocked, a grid's new-item row, a bound grid given new columns.</summary>
+Public Class PantallasDevExpressTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    Private Shared Function Tabla(grilla As Control) As DataGridView
+        Return grilla.Controls.OfType(Of DataGridView)().Single()
+    End Function
+
+    <Fact>
+    Public Sub ElBuscadorEligeUnDepartamentoConUnaSolaListaYDevuelveElTeclado()
+        Using pantalla As New ClienteEdit
+            pantalla.Id_Registro = 0
+            pantalla.Show()
+            Dim buscador As UC_Buscador_Nuevo = Ctl(pantalla, "cboDepartamento")
+            Dim miembro = Function(nombre As String) buscador.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(buscador)
+            Dim texto = buscador.popTexto
+            Dim abiertas = 0
+            AddHandler texto.Popup, Sub() abiertas += 1
+
+            texto.ShowPopup()   ' the arrow: its QueryPopUp searches and shows the list itself
+            Assert.Equal(1, abiertas)
+            Dim tb = DirectCast(miembro("GridControl1").DataSource, DataTable)
+            DirectCast(miembro("GridView1"), GridView).FocusedRowHandle = tb.Rows.IndexOf(tb.Select("ubigeo = 'LIMA'")(0))
+            buscador.Seleccionar()
+
+            Assert.Equal("LIMA", buscador.Descripcion)
+            Assert.False(texto.IsPopupOpen)
+            ' Under Mono a drop-down closed without being dismissed keeps the keyboard: the next key ended the program.
+            Dim teclado = GetType(Application).GetProperty("KeyboardCapture", BindingFlags.Static Or BindingFlags.NonPublic)
+            If teclado IsNot Nothing Then Assert.Null(teclado.GetValue(Nothing))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaBarraSeMuestraAunqueElDisenadorNoAcoplaSusControles()
+        Using pantalla As New Man_Usuario_Edit
+            pantalla.Show()
+            Dim items = DirectCast(Ctl(pantalla, "BarManager1"), BarManager).DockControls.
+                SelectMany(Function(d) d.Controls.OfType(Of ToolStrip)()).SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)())
+            Assert.Contains(DirectCast(Ctl(pantalla, "btnGrabar"), BarItem).Caption, items.Where(Function(i) i.Available).Select(Function(i) i.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnGrupoNuevoSeGrabaConElUsuarioEscritoEnLaFilaNueva()
+        Dim nombre = "GRUPO DX " & (Now.Ticks Mod 1000000000)
+        Try
+            Using pantalla As New Man_Erp_Grupo_Edit
+                pantalla.Id_Registro = 0
+                pantalla.Show()
+                Ctl(pantalla, "txtDesc").EditValue = nombre
+                Dim usuarios = Tabla(Ctl(pantalla, "GridControl1"))
+                Assert.Equal(1, usuarios.RowCount)   ' no members yet: only the new-item row
+                usuarios.Rows(0).Cells(0).Value = "VENTAS"
+                Application.DoEvents()
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Assert.Equal("VENTAS", Ejecutar("SELECT STRING_AGG(u.codigo_usuario, ',') FROM erp_grupo g JOIN erp_grupo_usuario u ON u.idgrupo = g.idgrupo WHERE g.grupo = @g", "@g", nombre))
+        Finally
+            Ejecutar("DELETE FROM erp_grupo_usuario WHERE idgrupo IN (SELECT idgrupo FROM erp_grupo WHERE grupo = @g)", "@g", nombre)
+            Ejecutar("DELETE FROM erp_grupo WHERE grupo = @g", "@g", nombre)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PuntosChicMuestraLosMovimientosDespuesDeLosSaldos()
+        Dim numero = "8" & (Now.Ticks Mod 1000000000).ToString("000000000")
+        Dim id = CInt(Ejecutar("INSERT INTO puntos_tarjeta (numero_tarjeta, idpersona, dni, nombre) VALUES (@n, 3, '12345678', 'TITULAR DX') RETURNING idtarjeta", "@n", numero))
+        Try
+            Ejecutar("INSERT INTO puntos_movimiento (idtarjeta, tipo, puntos, importe, documento, fecha_vencimiento, idsucursal) VALUES " &
+                     "(@t, 1, 5, 100, 'B001-1', @v, 1), (@t, 2, -2, 10, 'B001-2', @v, 1)", "@t", id, "@v", Today.AddYears(1))
+            Using pantalla As New PuntosChicGaldabex
+                pantalla.Show()
+                Ctl(pantalla, "txtNumeroTarjeta").EditValue = numero
+                pantalla.hilo_saldo_inicio()
+                pantalla.hilo_saldo_fin()
+                pantalla.hilo_movimiento_inicio()
+                pantalla.hilo_movimiento_fin()
+                Dim movimientos = Tabla(Ctl(pantalla, "GridControl1"))
+                Assert.Equal(2, movimientos.RowCount)
+                Assert.Contains("Total Puntos", movimientos.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM puntos_movimiento WHERE idtarjeta = @t", "@t", id)
+            Ejecutar("DELETE FROM puntos_tarjeta WHERE idtarjeta = @t", "@t", id)
+        End Try
+    End Sub
+
+End Class
