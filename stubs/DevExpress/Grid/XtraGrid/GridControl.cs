@@ -302,6 +302,7 @@ namespace DevExpress.XtraGrid
         internal void InvalidateRow(int rowHandle)
         {
             if (rowHandle >= 0 && rowHandle < Table.RowCount) Table.InvalidateRow(rowHandle);
+            if (Footer.Visible && view is GridView gv) Footer.Text = gv.FooterText() ?? ""; // the summaries follow the value
         }
 
         internal void BeginEdit(ColumnView v) { if (v == view && Table.CurrentCell != null) Table.BeginEdit(true); }
