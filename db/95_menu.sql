@@ -183,8 +183,6 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (179, 'Bind Card', 171, 'BindCard', 8, 28),
 (180, 'Búsqueda Avanzada', 171, 'BusquedaAvanzada', 9, 28),
 (181, 'Características', 171, 'Caracteristicas', 10, 28),
-(182, 'Categoria', 171, 'Man_Familia_Familia_SUNAT_Edit', 11, 28),
-(183, 'Categoria', 171, 'Man_Familia_Segmento_SUNAT_Edit', 12, 28),
 (184, 'Consumo de Maquinarias', 171, 'ConsumoMaquinaria', 13, 28),
 (185, 'Contro de Abastecimientos', 171, 'ControlAbastecimientos', 14, 28),
 (186, 'Corte de Inventario', 171, 'CorteInventario', 15, 28),
@@ -192,7 +190,7 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (188, 'Cruce de Inventarios', 171, 'CruceSaldosTorbetor', 17, 28),
 (189, 'Códigos con Ajuste de costo', 171, 'CodigosAjusteCosto', 18, 28),
 (190, 'Existecias por Criterios', 171, 'Stock', 19, 28),
-(191, 'Familia de Productos', 171, 'Man_Familia_Categoria_Linea_SUNAT', 20, 28),
+(191, 'Familia de Productos', 171, 'Man_Familia_SUNAT', 20, 28),
 (192, 'Guías Corporativas', 171, 'GuiaRemisionCorporativo', 21, 28),
 (193, 'Imagenes', 171, 'Firmas', 22, 28),
 (194, 'Impresion de Etiquetas', 171, 'ImpresionEtiquetas', 23, 28),
@@ -229,7 +227,7 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (225, 'Tipo Doc.', 171, 'Man_Tipo_Identidad_Edit', 54, 28),
 (226, 'Toma de Inventario', 171, 'InventarioEdit', 55, 28),
 (227, 'Transf. Inconsistentes', 171, 'TransferenciasInconsistentes', 56, 28),
-(228, 'Transformación', 171, 'TransformacionesEdit', 57, 28),
+(228, 'Transformación', 171, 'Transformaciones', 57, 28),
 (229, 'Transportistas', 171, 'Transportistas', 58, 28),
 (230, 'Variación de Costo Unit.', 171, 'VariacionCostoUnitario', 59, 28),
 (231, 'BloqueoAlmacenes', 171, 'BloqueoAlmacenes', 60, 28),
@@ -238,6 +236,7 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (234, 'PartesAlmacen', 171, 'PartesAlmacen', 63, 28),
 (235, 'StockFecha', 171, 'StockFecha', 64, 28),
 (432, 'Productos', 171, 'Man_Producto', 65, 28),
+(433, 'Familias', 171, 'Man_Familia', 66, 28),
 (236, 'Reposición y Transferencias', 0, NULL, 6, 28),
 (237, 'Análisis de TRF', 236, 'analisisTRF', 1, 28),
 (238, 'Análisis Tienda Línea', 236, 'Man_ParametroTiendaLinea', 2, 28),
@@ -294,7 +293,6 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (289, 'Autorizaciones', 287, 'Man_SRI_Autorizacion', 2, 23),
 (290, 'Buenos Contribuyentes', 287, 'Man_Buen_Contribuyente', 3, 23),
 (291, 'Cajas Chicas', 287, 'Cajas', 4, 23),
-(292, 'Compensacion', 287, 'Tran_Compensacion_Edit', 5, 23),
 (293, 'Compensaciones', 287, 'Tran_Compensacion', 6, 23),
 (294, 'Compra', 287, 'Tran_Documento_Recepcion_Compra_No_Registrado', 7, 23),
 (295, 'Control de Pago de Letras', 287, 'Tran_Documento_Letra_X_Cobrar_Control_Pago', 8, 23),
@@ -303,7 +301,6 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (298, 'Estado de Cuentas x Cobrar', 287, 'Con_Estado_Cuenta_x_Cobrar', 11, 23),
 (299, 'Facturacion', 287, 'Tran_Cuentas_x_Cobrar_DetalleDoc', 12, 23),
 (300, 'Ingresos', 287, 'Tran_Movimiento_Cuenta_Banco_Ingreso', 13, 23),
-(301, 'Liquidacion', 287, 'Tran_Liquidacion_Edit', 14, 23),
 (302, 'Liquidaciones', 287, 'Tran_Liquidacion', 15, 23),
 (303, 'Mov. Caja Banco', 287, 'Con_Movimiento_Cuenta_Banco', 16, 23),
 (304, 'No Registrado', 287, 'Tran_Liquidacion_No_Registrado', 17, 23),
@@ -363,7 +360,6 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (359, 'Reporte de Marcaciones', 348, 'AnalisisAsistencia', 11, 5005),
 (360, 'Tipos de Incidentes', 348, 'Man_Incidentes', 12, 5005),
 (361, 'Trabajador', 348, 'AsignarHorario_Edit', 13, 5005),
-(362, 'Trabajador', 348, 'RegAsistencias_Edit', 14, 5005),
 (363, 'Trabajadores', 348, 'Man_Trabajador', 15, 5005),
 (364, 'Zona', 348, 'RegistroAsistencia', 16, 5005),
 (365, 'Zona', 348, 'RegistroAsistencias', 17, 5005),
@@ -437,9 +433,9 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 -- The lists from which the menu lets the user choose the record a screen works on (Principal.Elegir): kinds of
 -- search whose columns are named as the screen's properties they set. 9501: the physical counts (InventarioEdit),
 -- 9502: the documents with a balance to collect (Tran_Cuentas_x_Cobrar_DetalleDoc), 9503: the sales a credit note
--- is made for (VentaRapidaNuevaNCLocal, VentaRapidaNuevaNCRemoto).
+-- is made for or that are edited (VentaRapidaNuevaNCLocal, VentaRapidaNuevaNCRemoto, VentaRapidaRetailEditLocal).
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
 (9501, 'id_registro', 'glosa', 'Tomas de Inventario', 'SELECT t.codigo_inventario AS id_registro, t.fecha, t.codigo_almacen, al.almacen, t.glosa FROM toma_inventario t LEFT JOIN almacen al ON CAST(al.idalmacen AS varchar(20)) = t.codigo_almacen WHERE t.codigo_estado <> ''05'''),
 (9502, 'codigo_movimiento_caja', 'documento', 'Documentos por cobrar', 'SELECT c.idtransaccion AS codigo_movimiento_caja, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.importe_total - c.importe_acuenta AS pendiente FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.importe_acuenta < c.importe_total AND c.codigo_documento NOT IN (''003'', ''069'')'),
-(9503, 'idtransaccion', 'documento', 'Ventas', 'SELECT c.idtransaccion, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.codigo_documento, c.numero_serie, c.numero_documento, c.flag_docmanual, c.tipo_cambio AS tipocambio FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.codigo_documento NOT IN (''003'', ''069'')')
+(9503, 'idtransaccion', 'documento', 'Ventas', 'SELECT c.idtransaccion, c.idtransaccion AS codigo_movimiento_caja, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.codigo_documento, c.numero_serie, c.numero_documento, c.flag_docmanual, c.tipo_cambio AS tipocambio FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.codigo_documento NOT IN (''003'', ''069'')')
 ON CONFLICT (idbusqueda) DO NOTHING;

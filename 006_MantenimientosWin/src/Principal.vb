@@ -109,11 +109,14 @@ Public Class Principal
     ''' (chosen from a list). False when the user closes the list without a choice.
     ''' </summary>
     Private Function Preparar(pantalla As Object) As Boolean
+        ' A screen that edits one record starts on a new one (0), as its callers set it: setting it loads some of them.
+        Dim registro As PropertyInfo = pantalla.GetType().GetProperty("Id_Registro")
+        If registro IsNot Nothing AndAlso registro.CanWrite AndAlso registro.PropertyType Is GetType(Integer) Then registro.SetValue(pantalla, 0)
         Select Case pantalla.GetType().Name
             Case "TipoCambioEdit"
                 pantalla.Nuevo = True
-            Case "CambioDineroEdit", "VendedorEdit"
-                pantalla.Id_Registro = 0
+            Case "Usuario_Edit"
+                pantalla.IDRegistro = Nothing
             Case "CriteriosExteriorAdd"
                 pantalla.filtro = "1 = 1"
             Case "Man_Centro_Costo_Contable_Edit"
@@ -122,15 +125,15 @@ Public Class Principal
             Case "VentaTortevexDet"
                 pantalla.fecha = Now.ToShortDateString()
                 pantalla.idsucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))
-            Case "VentaRapidaRetail", "VentaRapidaRetailEC"
+            Case "VentaRapidaRetail", "VentaRapidaRetailEC", "VentaRapidaRetailEditLocal"
+                pantalla.TBTarjeta = New FormaPagoComercial_BL().Listar_Todos_Tarjetas_Credito()
+                If TypeOf pantalla Is VentaRapidaRetailEditLocal Then Return Elegir(pantalla, Busqueda.Ventas, False)
                 pantalla.TBValesAutomaticos = New ValeAutomatico_BL().ValesAutomaticosVigentes(CInt(ConfigurationManager.AppSettings("idsucursal")))
                 pantalla.TBValesXAplicar = New DataTable
-                pantalla.TBTarjeta = New FormaPagoComercial_BL().Listar_Todos_Tarjetas_Credito()
+                pantalla.TBValesXAplicarCategoria = New DataTable
+                pantalla.TBValesXAplicarTemporada = New DataTable
                 pantalla.BEParametrosPuntos = New ParametrosPuntos_BL().traerParametros()
-                If TypeOf pantalla Is VentaRapidaRetail Then
-                    pantalla.TBValesXAplicarCategoria = New DataTable
-                    pantalla.TBValesXAplicarTemporada = New DataTable
-                End If
+                pantalla.TBFormaPagoVenta = New FormaPagoComercial_BL().Listar_Todos()
             Case "InventarioEdit"
                 Return Elegir(pantalla, Busqueda.TomasInventario, True)
             Case "Tran_Cuentas_x_Cobrar_DetalleDoc"
