@@ -23,7 +23,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (5066, 'codigo_producto', 'producto', 'Productos', 'SELECT a.codigo_producto, a.producto, a.codigo_unimed, a.codigo_unimed AS "U.M.", a.codigo_padre, a.codigo_marca, a.precio, a.flag_inafecto, a.flag_icbper, a.flag_padre FROM productos a WHERE a.codigo_estado = ''01'''),
     (5048, 'centro_costo', 'descripcion', 'Centros de costo', 'SELECT a.idcc AS centro_costo, a.descripcion, a.anio, ''N'' AS flag_partida_obra FROM centro_costo a WHERE a.codigo_estado = ''01'''),
     (6, 'centro_costo', 'descripcion', 'Centros de costo', 'SELECT a.idcc AS centro_costo, a.descripcion, a.anio FROM centro_costo a WHERE a.codigo_estado = ''01'''),
-    (5051, 'idsucursal', 'sucursal', 'Sucursales', 'SELECT a.idsucursal, a.sucursal, a.abreviado, a.idempresa FROM m_sucursales a WHERE a.codigo_estado = ''01'''),
+    (5051, 'idsucursal', 'sucursal', 'Sucursales', 'SELECT a.idsucursal, a.sucursal, a.abreviado, a.idempresa, a.direccion1 AS direccion_sucursal, w.direccion AS direccion_almacen, a.codigo_punto_emision FROM m_sucursales a LEFT JOIN almacen w ON w.idalmacen = a.idalmacen WHERE a.codigo_estado = ''01'''),
     (5049, 'codigo_usuario', 'nombre', 'Usuarios', 'SELECT a.codigo_usuario, a.nombre, a.cargo, a.email FROM usuario a WHERE a.codigo_estado = ''01'''),
     (5030, 'codigo_usuario', 'nombre', 'Compradores', 'SELECT a.codigo_usuario, a.nombre, a.cargo FROM usuario a WHERE a.codigo_estado = ''01'''),
     (39, 'codigo_forpag', 'forma_pago', 'Formas de pago', 'SELECT a.codigo_forpag, a.forma_pago, a.nro_dias FROM forma_pago a WHERE a.codigo_estado = ''01'''),
@@ -53,7 +53,8 @@ ON CONFLICT DO NOTHING;
 
 -- Catalogs that kinds list and no other file holds: a customer's cluster, business type, customer type, guarantee and
 -- route (ClientesDatosComplementarios: kinds 44, 46, 47, 48, 51, with the columns UC_Buscador_Nuevo shows for them)
--- and the accounting annexes of an annex type (plan_contable.idtipoanexo; Anexo 5079, Provision_Destino 5173).
+-- and the accounting annexes of an annex type (plan_contable.idtipoanexo; Anexo 5079, Provision_Destino 5173). Kinds
+-- over tables of other files: the carriers (Transportista 26) and a customer's establishments (Establecimientos 5014).
 CREATE TABLE IF NOT EXISTS mb_demo.cluster_cliente (idcluster int PRIMARY KEY, cluster varchar(100), abreviado varchar(20), codigo_estado varchar(2) DEFAULT '01');
 CREATE TABLE IF NOT EXISTS mb_demo.tipo_negocio (idtipo_negocio int PRIMARY KEY, tipo_negocio varchar(100), abreviado varchar(20), codigo_estado varchar(2) DEFAULT '01');
 CREATE TABLE IF NOT EXISTS mb_demo.tipo_cliente (idtipo_cliente int PRIMARY KEY, tipo_cliente varchar(100), abreviado varchar(20), codigo_estado varchar(2) DEFAULT '01');
@@ -72,6 +73,8 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (47, 'idtipo_cliente', 'tipo_cliente', 'Tipos de cliente', 'SELECT a.idtipo_cliente, a.tipo_cliente, a.abreviado FROM tipo_cliente a WHERE a.codigo_estado = ''01'''),
     (48, 'idgarantia', 'garantia', 'Garantías', 'SELECT a.idgarantia, a.garantia, a.abreviado FROM garantia a WHERE a.codigo_estado = ''01'''),
     (51, 'idruta', 'ruta', 'Rutas', 'SELECT a.idruta, a.ruta FROM ruta a WHERE a.codigo_estado = ''01'''),
+    (26, 'codigo_transportista', 'transportista', 'Transportistas', 'SELECT a.codigo_transportista, a.transportista, a.numero_identidad, a.direccion, a.placa, a.vehiculo, a.numero_licencia, a.conductor, a.constancia_inscripcion FROM transportista a WHERE a.codigo_estado = ''01'''),
+    (5014, 'idlocal', 'local', 'Establecimientos', 'SELECT a.idlocal, a.local, a.codigo, a.direccion, a.idpersona FROM reposicion_local a WHERE a.codigo_estado = ''01'''),
     (5079, 'idanexo', 'anexo', 'Anexos', 'SELECT a.idanexo, a.anexo, a.idtipoanexo FROM anexo a WHERE a.codigo_estado = ''01'''),
     (5173, 'idanexo', 'anexo', 'Anexos', 'SELECT a.idanexo, a.anexo, a.idtipoanexo FROM anexo a WHERE a.codigo_estado = ''01''')
 ON CONFLICT DO NOTHING;

@@ -53,8 +53,8 @@ Public Class BusquedasTests
         Dim fallas As New List(Of String), tablas As New Dictionary(Of Integer, DataTable)
         For Each p In pantallas
             Dim codigo = String.Join(vbLf, p.Value)
-            For Each control In Regex.Matches(codigo, "(\w+)\.TipoBusqueda\s*=\s*[\w.]*eBusqueda_Nuevo\.(\w+)").Cast(Of Match).GroupBy(Function(m) m.Groups(1).Value)
-                Dim tipos = control.Select(Function(m) CInt([Enum].Parse(GetType(General.eBusqueda_Nuevo), m.Groups(2).Value, True))).Distinct().ToList()
+            For Each control In Regex.Matches(codigo, "(?:^[ \t]*|\bThen[ \t]+)(?:\w+\.)*?(\w+)\.TipoBusqueda\s*=\s*(?:[\w.]*eBusqueda_Nuevo\.(\w+)|(\d+)\b)", RegexOptions.Multiline).Cast(Of Match).GroupBy(Function(m) m.Groups(1).Value)
+                Dim tipos = control.Select(Function(m) If(m.Groups(3).Success, CInt(m.Groups(3).Value), CInt([Enum].Parse(GetType(General.eBusqueda_Nuevo), m.Groups(2).Value, True)))).Distinct().ToList()
                 Dim donde = p.Key & "." & control.Key & " "
                 For Each tipo In tipos
                     If tablas.ContainsKey(tipo) Then Continue For
