@@ -391,7 +391,7 @@ Partial Class FacturarGuias
         Me.lblSerie.Text = "Serie :"
         Me.rgDocumentoAlmacen.Location = New System.Drawing.Point(795, 130)
         Me.rgDocumentoAlmacen.Name = "rgDocumentoAlmacen"
-        Me.rgDocumentoAlmacen.Size = New System.Drawing.Size(190, 22)
+        Me.rgDocumentoAlmacen.Size = New System.Drawing.Size(290, 22)
         Me.LabelControl9.Location = New System.Drawing.Point(700, 130)
         Me.LabelControl9.Name = "LabelControl9"
         Me.LabelControl9.Size = New System.Drawing.Size(90, 20)

@@ -144,9 +144,10 @@ Public Class Pedidos_BL
         Return Datos.Tabla("SELECT codigo_vendedor AS idvendedor, vendedor, codigo_vendedor, abreviado FROM vendedor WHERE codigo_estado = '01' AND flag_mayorista = 'S' ORDER BY vendedor")
     End Function
 
-    ''' <summary>The customer's delivery points (persona_local).</summary>
+    ''' <summary>The customer's delivery points (persona_local); SECUENCIA is "place-ubigeo-agency", as the orders screen splits it.</summary>
     Public Function TraerLocales(ByVal Idpersona As Object) As DataTable
-        Return Datos.Tabla("SELECT secuencia AS idlocal, agencia AS local, direccion, departamento, provincia, distrito, ubigeo, numero_identidad FROM persona_local " &
+        Return Datos.Tabla("SELECT secuencia AS idlocal, CAST(secuencia AS varchar(10)) || '-' || COALESCE(ubigeo, '') || '-' || COALESCE(idagencia, '') AS ""SECUENCIA"", " &
+                           "agencia AS local, direccion, departamento, provincia, distrito, ubigeo, numero_identidad FROM persona_local " &
                            "WHERE idpersona = @id ORDER BY secuencia", "@id", CInt(Val(If(Idpersona, 0))))
     End Function
 
