@@ -1,4 +1,4 @@
-Imports System.Collections.Generic
+﻿Imports System.Collections.Generic
 
 ''' <summary>Sales documents of the point of sale: header (cabecera_documento), lines (detalle_documento), discounts
 ''' (detalle_documento_descuento), payment forms (movimiento_caja_venta) and their instalments (movimiento_caja_venta_cuotas).
@@ -15,15 +15,15 @@ Public Class DocumentoVenta_BL
         "c.idpromocion, c.puntos_ganados, c.tipo_venta AS tipoventa, c.referencia, c.idmotivo_manual, c.motivo_sunat, c.tipo_cambio_venta, c.usuario_creacion, c.idauditoria " &
         "FROM cabecera_documento c LEFT JOIN documento d ON d.codigo_documento = c.codigo_documento) c"
 
-    Friend Const Lineas As String = "SELECT d.idtransaccion, d.secuencia, d.codigo_producto, COALESCE(p.producto, d.producto) AS producto, p.codigo_unimed, p.codigo_marca, " &
+    Friend Const Lineas As String = "SELECT d.idtransaccion, d.secuencia, d.codigo_producto, COALESCE(p.producto, d.producto) AS producto, COALESCE(p.producto, d.producto) AS descripcion, p.codigo_unimed, p.codigo_marca, " &
         "p.codigo_categoria AS idcategoria, p.codigo_linea AS idlinea, d.cantidad, d.cantidad_devuelta, d.cantidad_regalo, d.precio_unitario, d.precio_unitario_real, " &
         "d.porcentaje_descuento AS porc_descuento, d.porc_descuento_real, d.porcentaje_descuento1 AS porc_descuento1, d.porcentaje_descuento2 AS porc_descuento2, " &
         "d.importe_descuento1 AS descuento1, d.importe_descuento2 AS descuento2, d.importe_descuento, d.idmotor, d.idmotor2, d.importe_subtotal, d.importe_impuesto, " &
-        "d.importe_total, d.importe_icbper, d.costo_unitario, d.costo_unitario AS costo_movimiento, d.codigo_vendedor, d.glosa_descuento, d.flag_inafecto, d.flag_icbper, " &
-        "d.flag_consignacion, d.flag_dscto_preferencial, d.idliquidacion, d.codigo_unimed_sunat, d.codigogs1 AS codigoGS1, " &
-        "p.codigo_padre, p.codigo_amarre, p.flag_no_kardex, p.flag_donacion, p.codigotemporada AS TemporadaIdItem, 0 AS TipoCompraIdItem, d.precio_unitario_real AS Precio, " &
+        "d.importe_total, d.importe_icbper, d.costo_unitario, d.costo_unitario AS costo_movimiento, d.codigo_vendedor, d.glosa_descuento, COALESCE(d.flag_inafecto, 'N') AS flag_inafecto, COALESCE(d.flag_icbper, 'N') AS flag_icbper, " &
+        "d.flag_consignacion, d.flag_dscto_preferencial, d.idliquidacion, COALESCE(d.codigo_unimed_sunat, 'NIU') AS codigo_unimed_sunat, d.codigogs1 AS codigoGS1, " &
+        "p.codigo_padre, COALESCE(p.codigo_amarre, '') AS codigo_amarre, p.flag_no_kardex, p.flag_donacion, p.codigotemporada AS TemporadaIdItem, 0 AS TipoCompraIdItem, d.precio_unitario_real AS Precio, " &
         "CAST(0 AS numeric(18,4)) AS Oferta, d.porcentaje_descuento AS Dscto, d.porcentaje_descuento, d.porcentaje_descuento AS porc_descuento_back, CAST('N' AS varchar(1)) AS flag_dscto, " &
-        "d.costo_unitario AS costo_movimientod, CAST(0 AS numeric(18,4)) AS stock, CAST(NULL AS timestamp) AS stock_fecha " &
+        "d.costo_unitario AS costo_movimientod, d.costo_unitario AS costo_unitariod, CASE WHEN d.flag_inafecto = 'S' THEN '0' ELSE '1' END AS flag_igv, CAST(0 AS numeric(18,4)) AS stock, CAST(NULL AS numeric(18,4)) AS stock_fecha " &
         "FROM detalle_documento d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto"
 
     Friend Const Movimientos As String = "SELECT m.idtransaccion, m.idtransaccion AS codigo_movimiento_caja, m.secuencia_movimiento, m.secuencia_movimiento AS movimiento, m.fecha, m.codigo_forma_pagoventa, f.forma_pagoventa, " &
@@ -260,7 +260,9 @@ Public Class DocumentoVenta_BL
 
     ''' <summary>The lines of the document that can still be returned (cantidad less what credit notes returned).</summary>
     Public Shared Function ListaDetalleNotaCredito(ByVal Idtransaccion As Object) As DataTable
-        Return Datos.Tabla("SELECT x.*, x.cantidad - x.cantidad_devuelta AS cantidad_disponible FROM (" & Lineas & " WHERE d.idtransaccion = @id) x " &
+        Return Datos.Tabla("SELECT x.*, x.cantidad - x.cantidad_devuelta AS cantidad_disponible, x.cantidad - x.cantidad_devuelta AS saldo, CAST(0 AS numeric(18,2)) AS total_afecto, " &
+                           "CAST(0 AS numeric(18,2)) AS total_inafecto, CAST('' AS varchar(10)) AS cant_devolver, CAST(0 AS numeric(18,4)) AS cantidad_new, " &
+                           "CAST('' AS varchar(50)) AS codigo_producto_new, CAST('' AS varchar(250)) AS producto_new FROM (" & Lineas & " WHERE d.idtransaccion = @id) x " &
                            "WHERE x.cantidad - x.cantidad_devuelta > 0 ORDER BY x.secuencia", "@id", CInt(Val(If(Idtransaccion, 0))))
     End Function
 

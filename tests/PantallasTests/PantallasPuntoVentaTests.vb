@@ -69,4 +69,34 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>The credit note of a sale (VentaRapidaNuevaNCLocal opened with the sale): the customer's panel, its lines and the four kinds
+    ''' of note; Imprimir records the note against the sale.</summary>
+    <Fact>
+    Public Sub Nota_de_credito_de_una_venta_muestra_sus_lineas_y_se_graba()
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
+        Using mdi As New Form With {.IsMdiContainer = True}, pantalla As New VentaRapidaNuevaNCLocal With {.Idtransaccion = id}
+            mdi.Show()
+            pantalla.MdiParent = mdi
+            pantalla.Show()
+            Assert.Equal("PEREZ GOMEZ JUAN", Ctl(pantalla, "DockPanel2").Text)
+            Assert.Equal(4, Ctl(pantalla, "rgTipoNotaCredito").Properties.Items.Count)
+            Dim lineas As DataTable = Ctl(pantalla, "GridControl1").DataSource
+            Assert.Equal(Venta.Producto, lineas.Rows(0)("codigo_producto"))
+            Dim vista = Ctl(pantalla, "GridView2")
+            vista.FocusedRowHandle = 0
+            vista.SetFocusedRowCellValue("cantidad", 1)
+            ' The kind of document is asked in a dialog: the electronic credit note.
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of TicketDocManual).ToList()
+                                           Ctl(f, "btnElectronico").PerformClick()
+                                       Next
+                                   End Sub
+                t.Start()
+                Ctl(pantalla, "btnImprimir").PerformClick()
+            End Using
+        End Using
+        Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion_referencia = @id AND flag_notacredito = 'S'", "@id", id)))
+    End Sub
+
 End Class
