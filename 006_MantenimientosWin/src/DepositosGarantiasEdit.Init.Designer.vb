@@ -204,7 +204,7 @@ Partial Class DepositosGarantiasEdit
         Me.LabelControl5.Text = "Garantía :"
         Me.cboGarantia.Location = New System.Drawing.Point(330, 96)
         Me.cboGarantia.Name = "cboGarantia"
-        Me.cboGarantia.Size = New System.Drawing.Size(262, 22)
+        Me.cboGarantia.Size = New System.Drawing.Size(190, 22)
         Me.LabelControl6.Location = New System.Drawing.Point(530, 99)
         Me.LabelControl6.Name = "LabelControl6"
         Me.LabelControl6.Text = "Importe :"
@@ -282,9 +282,9 @@ Partial Class DepositosGarantiasEdit
         Me.GroupBox1.Controls.Add(Me.cboVendedor)
         Me.rgTipo.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Anticipo"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Regularización")})
         Me.rgTipo.EditValue = 1
-        Me.rgTipo.Location = New System.Drawing.Point(440, 20)
+        Me.rgTipo.Location = New System.Drawing.Point(300, 78)
         Me.rgTipo.Name = "rgTipo"
-        Me.rgTipo.Size = New System.Drawing.Size(110, 60)
+        Me.rgTipo.Size = New System.Drawing.Size(250, 28)
         Me.GroupBox1.Controls.Add(Me.rgTipo)
         Me.cbCaja.Properties.DisplayMember = "descripcion"
         Me.cbCaja.Properties.ValueMember = "indice"

@@ -99,4 +99,33 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion_referencia = @id AND flag_notacredito = 'S'", "@id", id)))
     End Sub
 
+    ''' <summary>The advance deposited at a register (IngresoCaja, as DepositosGarantiasEdit opens it): saved, then its receipt goes to the
+    ''' shared ticket printer through "print /d:", here the spool printer of stubs/Print.</summary>
+    <Fact>
+    Public Sub Ingreso_a_caja_se_graba_y_su_recibo_va_a_la_impresora()
+        Dim raiz = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
+        Environment.SetEnvironmentVariable("PATH", raiz & "/stubs/Print:" & Environment.GetEnvironmentVariable("PATH"))
+        Dim spool = Path.Combine(ConfigurationManager.AppSettings("ruta_impresion_pos"), "impresora", "bematech")
+        Dim antes = If(Directory.Exists(spool), Directory.GetFiles(spool).Length, 0)
+        Dim id As Integer, banco As String = "", cuenta As String = ""
+        Using pantalla As New IngresoCaja With {.Tipo_movimiento = 1}
+            pantalla.Show()
+            Ctl(pantalla, "deFechaEmision").EditValue = Today
+            Dim cajas As DataTable = Ctl(pantalla, "cbCaja").Properties.DataSource
+            Dim caja = cajas.Select("descripcion = 'CAJA 1 TIENDA DEMO'")(0)
+            Ctl(pantalla, "cbCaja").EditValue = caja("indice")
+            banco = caja("codigo_banco") : cuenta = caja("cuenta_banco")
+            Ctl(pantalla, "cboVendedor").Codigo = 21
+            Ctl(pantalla, "txtNumeroOperacion").EditValue = "OP-31"
+            Ctl(pantalla, "txtImporte").EditValue = 150D
+            Ctl(pantalla, "btnGuardar").PerformClick()
+            id = pantalla.Idmovimiento
+        End Using
+        Assert.True(id > 0)
+        Assert.Equal(150D, CDec(Ejecutar("SELECT importe FROM movimiento_cuenta_banco WHERE codigo_banco = @b AND cuenta_banco = @c AND movimiento = @id", "@b", banco, "@c", cuenta, "@id", id)))
+        Dim recibos = Directory.GetFiles(spool).OrderBy(Function(f) File.GetLastWriteTime(f)).ToList()
+        Assert.Equal(antes + 1, recibos.Count)
+        Assert.Contains("Nro :" & id.ToString("000000"), File.ReadAllText(recibos.Last()))
+    End Sub
+
 End Class
