@@ -10,6 +10,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.almacen (
     flag_noreportes varchar(1) DEFAULT 'N', flag_ajuste varchar(1) DEFAULT 'N', flag_nostock varchar(1) DEFAULT 'N', flag_surtido varchar(1) DEFAULT 'N',
     flag_transito varchar(1) DEFAULT 'N', flag_no_kardex_contable varchar(1) DEFAULT 'N', flag_almacen_consignacion varchar(1) DEFAULT 'N',
     flag_consignaciones varchar(1) DEFAULT 'N', flag_colas varchar(1) DEFAULT 'N', flag_externo varchar(1) DEFAULT 'N', flag_corporativo varchar(1) DEFAULT 'N',
+    flag_cd varchar(1) DEFAULT 'N', flag_suministro varchar(1) DEFAULT 'N', flag_tela varchar(1) DEFAULT 'N',
     fecha_bloqueo timestamp, codigo_estado varchar(2) DEFAULT '01', idauditoria int DEFAULT 0);
 CREATE TABLE IF NOT EXISTS mb_demo.almacen_proyecto (idalmacen int, idproyecto int);
 CREATE TABLE IF NOT EXISTS mb_demo.almacen_frente (idalmacen int, iditem int, idcaracteristica_frente int);
@@ -164,7 +165,11 @@ INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abrevi
     (8, 'INGRESO POR CONSIGNACION', 'CONS-I', 'E', 7, 'N', 'N', 'S', 'N');
 SELECT setval(pg_get_serial_sequence('mb_demo.almacen_movimiento', 'idmovimiento'), 8);
 INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT a.idalmacen, m.idmovimiento FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
+-- The administrator may read, write and annul every movement in the demo warehouses (only user Q edits privileges on screen)
+INSERT INTO mb_demo.almacen_privilegio (idalmacen, codigo_usuario, idmovimiento, flag_r, flag_w, flag_d) SELECT a.idalmacen, 'ADMIN', m.idmovimiento, 'S', 'S', 'S' FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
 INSERT INTO mb_demo.almacen_empresa (idalmacen, idempresa) VALUES (1, 1), (2, 1);
+-- The warehouse requirement's document (the requirement lists show the documents with flag_requerimiento)
+INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, flag_requerimiento, flag_serie) VALUES ('RQ', 'REQUERIMIENTO', 'REQ', 'S', 'N');
 INSERT INTO mb_demo.tipo_cola (idtipocola, descripcion) VALUES (1, 'PEDIDOS'), (2, 'TRANSFERENCIAS'), (3, 'REPOSICIONES');
 INSERT INTO mb_demo.separacion_tipo (idseparacion_tipo, separacion_tipo) VALUES (1, 'RESERVA PARA CLIENTE'), (2, 'RESERVA PARA EVENTO'), (3, 'RESERVA PARA TIENDA');
 INSERT INTO mb_demo.tipo_localizacion (idtipo_localizacion, tipo_localizacion, nivel) VALUES (1, 'PAIS', 1), (2, 'DEPARTAMENTO', 2), (3, 'PROVINCIA', 3), (4, 'DISTRITO', 4);
