@@ -69,4 +69,63 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>The credit note of a sale (VentaRapidaNuevaNCLocal opened with the sale): the customer's panel, its lines and the four kinds
+    ''' of note; Imprimir records the note against the sale.</summary>
+    <Fact>
+    Public Sub Nota_de_credito_de_una_venta_muestra_sus_lineas_y_se_graba()
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
+        Using mdi As New Form With {.IsMdiContainer = True}, pantalla As New VentaRapidaNuevaNCLocal With {.Idtransaccion = id}
+            mdi.Show()
+            pantalla.MdiParent = mdi
+            pantalla.Show()
+            Assert.Equal("PEREZ GOMEZ JUAN", Ctl(pantalla, "DockPanel2").Text)
+            Assert.Equal(4, Ctl(pantalla, "rgTipoNotaCredito").Properties.Items.Count)
+            Dim lineas As DataTable = Ctl(pantalla, "GridControl1").DataSource
+            Assert.Equal(Venta.Producto, lineas.Rows(0)("codigo_producto"))
+            Dim vista = Ctl(pantalla, "GridView2")
+            vista.FocusedRowHandle = 0
+            vista.SetFocusedRowCellValue("cantidad", 1)
+            ' The kind of document is asked in a dialog: the electronic credit note.
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of TicketDocManual).ToList()
+                                           Ctl(f, "btnElectronico").PerformClick()
+                                       Next
+                                   End Sub
+                t.Start()
+                Ctl(pantalla, "btnImprimir").PerformClick()
+            End Using
+        End Using
+        Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion_referencia = @id AND flag_notacredito = 'S'", "@id", id)))
+    End Sub
+
+    ''' <summary>The advance deposited at a register (IngresoCaja, as DepositosGarantiasEdit opens it): saved, then its receipt goes to the
+    ''' shared ticket printer through "print /d:", here the spool printer of stubs/Print.</summary>
+    <Fact>
+    Public Sub Ingreso_a_caja_se_graba_y_su_recibo_va_a_la_impresora()
+        Dim raiz = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
+        Environment.SetEnvironmentVariable("PATH", raiz & "/stubs/Print:" & Environment.GetEnvironmentVariable("PATH"))
+        Dim spool = Path.Combine(ConfigurationManager.AppSettings("ruta_impresion_pos"), "impresora", "bematech")
+        Dim antes = If(Directory.Exists(spool), Directory.GetFiles(spool).Length, 0)
+        Dim id As Integer, banco As String = "", cuenta As String = ""
+        Using pantalla As New IngresoCaja With {.Tipo_movimiento = 1}
+            pantalla.Show()
+            Ctl(pantalla, "deFechaEmision").EditValue = Today
+            Dim cajas As DataTable = Ctl(pantalla, "cbCaja").Properties.DataSource
+            Dim caja = cajas.Select("descripcion = 'CAJA 1 TIENDA DEMO'")(0)
+            Ctl(pantalla, "cbCaja").EditValue = caja("indice")
+            banco = caja("codigo_banco") : cuenta = caja("cuenta_banco")
+            Ctl(pantalla, "cboVendedor").Codigo = 21
+            Ctl(pantalla, "txtNumeroOperacion").EditValue = "OP-31"
+            Ctl(pantalla, "txtImporte").EditValue = 150D
+            Ctl(pantalla, "btnGuardar").PerformClick()
+            id = pantalla.Idmovimiento
+        End Using
+        Assert.True(id > 0)
+        Assert.Equal(150D, CDec(Ejecutar("SELECT importe FROM movimiento_cuenta_banco WHERE codigo_banco = @b AND cuenta_banco = @c AND movimiento = @id", "@b", banco, "@c", cuenta, "@id", id)))
+        Dim recibos = Directory.GetFiles(spool).OrderBy(Function(f) File.GetLastWriteTime(f)).ToList()
+        Assert.Equal(antes + 1, recibos.Count)
+        Assert.Contains("Nro :" & id.ToString("000000"), File.ReadAllText(recibos.Last()))
+    End Sub
+
 End Class
