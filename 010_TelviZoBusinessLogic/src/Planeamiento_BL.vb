@@ -2,7 +2,7 @@
 ''' their summary, budget and follow-up against the purchase orders.</summary>
 Public Class Planeamiento_BL
 
-    Private Const Lineas As String = "SELECT a.*, a.descripcion AS descripcion_ba, a.fase AS idfase, c.canal, m.marca, p.persona AS ""Cliente"", e.estado, 'N' AS ok, " &
+    Private Const Lineas As String = "SELECT a.*, a.descripcion AS descripcion_ba, a.fase AS idfase, c.canal, m.marca, p.persona AS ""Cliente"", e.estado, FALSE AS ok, " &
         "a.costo_unit_local_plan * a.unidades AS costoplanificado, a.costo_unit_local_neg * a.unidades AS costonegociado FROM plan_ba a LEFT JOIN canal c ON c.idcanal = a.idcanal " &
         "LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN persona p ON p.idpersona = a.idcliente LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE a.codigo_estado <> '05'"
 
@@ -115,8 +115,9 @@ Public Class Planeamiento_BL
         Dim nombres As New System.Collections.Generic.List(Of String)({"idplan"})
         Dim p As New System.Collections.Generic.List(Of Object)({"@idplan", IdPlan})
         For Each c In Columnas(l, r.Table)
-            If c = "idplan_ba" OrElse c = "idplan" Then Continue For
-            nombres.Add(c) : p.Add("@" & c) : p.Add(If(IsDBNull(r(c)), Nothing, r(c)))
+            ' An empty cell keeps the column's default (a new line's codigo_estado '01').
+            If c = "idplan_ba" OrElse c = "idplan" OrElse IsDBNull(r(c)) Then Continue For
+            nombres.Add(c) : p.Add("@" & c) : p.Add(r(c))
         Next
         l.Ejecutar("INSERT INTO plan_ba (" & String.Join(", ", nombres) & ") VALUES (@" & String.Join(", @", nombres) & ")", p.ToArray())
     End Sub
