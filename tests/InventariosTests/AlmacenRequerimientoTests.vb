@@ -29,4 +29,19 @@ Public Class AlmacenRequerimientoTests
         Assert.Equal(2D, CDec(Assert.Single(fila)("cantidad")))
     End Sub
 
+    ''' <summary>Toma de Inventario > Ajuste: the count's difference becomes the adjustment exit Ajuste_Edit's movements say, once.</summary>
+    <Fact>
+    Public Sub Ajuste_de_la_toma_lleva_el_stock_a_lo_contado()
+        Dim p = "J" & Now.Ticks
+        Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 1, .Codigo_Documento = "007", .Fecha = Now.AddMinutes(-1),
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = 10, .Costo_Movimiento = 10}})}, Nothing, Nothing, Nothing, Nothing)
+        Dim toma As New TomaInventario_BE With {.Codigo_Almacen = "1", .Fecha = Today, .Glosa = "CONTEO",
+            .Detalles = New List(Of TomaInventario_BE.DetalleBE)({New TomaInventario_BE.DetalleBE With {.Secuencia = 1, .Codigo_Producto = p, .Cantidad = 8}})}
+        Assert.True(TomaInventario_BL.Nuevo(toma))
+        Assert.True(TomaInventario_BL.Generar_Ajuste(toma.Codigo_Inventario, "1", Nothing, False, 5, 6))
+        Assert.Equal(8D, Kardex_BL.buscarStock(p, 1))
+        Assert.False(IsDBNull(TomaInventario_BL.Listar_Todos_Detalles(toma.Codigo_Inventario, "1").Rows(0)("codigo_guia_almacen")))
+        Assert.False(TomaInventario_BL.Generar_Ajuste(toma.Codigo_Inventario, "1", Nothing, False, 5, 6))
+    End Sub
+
 End Class
