@@ -3,9 +3,9 @@ Imports TelviZo.BusinessLogic
 ''' <summary>
 ''' A help desk ticket. New (Id_Registro 0): the store opens it with the incident type, the employee, the group and
 ''' its description. Existing: its history is shown (from the list's row in TBTicket); from the technician's module
-''' (From_Aprob_Tecnico "0") the technician accepts an open ticket or finishes an accepted one with the text of
-''' "Atención"; opened for conformity (From_Conformidad "1" or Activo) Grabar gives the store's conformity to a finished
-''' ticket, which closes it. Other modules only see it.
+''' (From_Aprob_Tecnico "0") the technician attends an open ticket with the text of "Atención"; opened for conformity
+''' (From_Conformidad "1" or Activo) Grabar gives the store's conformity, with its text, to an attended ticket, which closes it.
+''' Other modules only see it.
 ''' </summary>
 Public Class Man_Incidente_Ticket_Edit
 
@@ -47,13 +47,14 @@ Public Class Man_Incidente_Ticket_Edit
                 txtGrupo.EditValue = r("GRUPO")
                 memDescripcion.EditValue = r("DESCRIPCION_FECHA_EMISION")
                 memHistorial.EditValue = "Emitido: " & CStr(r("FECHA_EMISION")) & " - " & CStr(r("EMPLEADO")) & vbCrLf &
-                    "Aceptado: " & CStr(If(IsDBNull(r("FECHA_ACEPTACION_SOLIC")), "", r("FECHA_ACEPTACION_SOLIC"))) & " " & CStr(If(IsDBNull(r("DESCRIPCION_ACEPTACION_SOLIC")), "", r("DESCRIPCION_ACEPTACION_SOLIC"))) & vbCrLf &
-                    "Fin técnico: " & CStr(If(IsDBNull(r("FECHA_FIN_TECNICO")), "", r("FECHA_FIN_TECNICO"))) & " " & CStr(If(IsDBNull(r("DESCRIPCION_FIN_TECNICO")), "", r("DESCRIPCION_FIN_TECNICO"))) & vbCrLf &
+                    "Fin técnico: " & CStr(If(IsDBNull(r("FECHA_FIN_TECNICO")) OrElse Year(CDate(r("FECHA_FIN_TECNICO"))) = 1900, "", r("FECHA_FIN_TECNICO"))) & " " & CStr(If(IsDBNull(r("DESCRIPCION_FIN_TECNICO")), "", r("DESCRIPCION_FIN_TECNICO"))) & vbCrLf &
+                    "Conformidad: " & CStr(If(IsDBNull(r("FECHA_ACEPTACION_SOLIC")), "", r("FECHA_ACEPTACION_SOLIC"))) & " " & CStr(If(IsDBNull(r("DESCRIPCION_ACEPTACION_SOLIC")), "", r("DESCRIPCION_ACEPTACION_SOLIC"))) & vbCrLf &
                     "Estado: " & CStr(If(IsDBNull(r("TIPO_ESTADO")), r("ESTADO"), r("TIPO_ESTADO")))
             End If
-            ' Only the technician's module attends the ticket, and only while it is not done.
-            memAtencion.Enabled = From_Aprob_Tecnico = "0" AndAlso Not Realizado AndAlso Not Conformidad
-            btnGrabar.Enabled = memAtencion.Enabled OrElse Conformidad
+            ' Only the technician's module attends the ticket, and only while it is not done; the conformity's text goes in the same box.
+            memAtencion.Enabled = From_Aprob_Tecnico = "0" AndAlso Not Realizado OrElse Conformidad
+            If Conformidad Then lblAtencion.Text = "Conformidad :"
+            btnGrabar.Enabled = memAtencion.Enabled
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
@@ -68,17 +69,17 @@ Public Class Man_Incidente_Ticket_Edit
                 End If
                 Id_Registro = IncidenteTicket_BL.Nuevo(CInt(cboIncidente.EditValue), CInt(Val(busEmpleado.Codigo)), CStr(If(txtGrupo.EditValue, "")), CStr(memDescripcion.EditValue))
                 AlertControl1.Show(Me, "Nuevo Registro", "Se genero el ticket " & Id_Registro, "Ok", My.Resources.ok)
-            ElseIf Conformidad Then
-                If Not IncidenteTicket_BL.Conformidad(Id_Registro) Then
-                    AlertControl1.Show(Me, "Denegado", "El técnico aún no termina la atención del ticket", "", My.Resources.problema)
-                    Exit Sub
-                End If
             Else
                 If CStr(If(memAtencion.EditValue, "")).Trim() = "" Then
                     AlertControl1.Show(Me, "Denegado", "Ingrese la descripción de la atención", "", My.Resources.problema)
                     Exit Sub
                 End If
-                If Not IncidenteTicket_BL.Atender(Id_Registro, CStr(memAtencion.EditValue)) Then
+                If Conformidad Then
+                    If Not IncidenteTicket_BL.Conformidad(Id_Registro, CStr(memAtencion.EditValue)) Then
+                        AlertControl1.Show(Me, "Denegado", "El técnico aún no atiende el ticket", "", My.Resources.problema)
+                        Exit Sub
+                    End If
+                ElseIf Not IncidenteTicket_BL.Atender(Id_Registro, CStr(memAtencion.EditValue)) Then
                     AlertControl1.Show(Me, "Denegado", "El ticket no se encuentra pendiente de atención", "", My.Resources.problema)
                     Exit Sub
                 End If

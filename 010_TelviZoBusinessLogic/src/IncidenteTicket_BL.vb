@@ -1,12 +1,11 @@
-''' <summary>Help desk tickets (incidente_ticket): opened by a store (emision, '06'), accepted by the technician (aceptacion, '04'),
-''' finished by the technician (fin tecnico, '10'), closed by the store's conformity ('07'), annulled ('05') or deleted while no
-''' expense settlement holds them. ESTADO is the state's code, TIPO_ESTADO its name (the help desk's own); FECHA_FIN_TECNICO is 1900-01-01 while there is none.</summary>
+''' <summary>Help desk tickets (incidente_ticket): opened by a store (emision, '06'), attended by the technician (fin tecnico, '10'),
+''' closed by the store's conformity (aceptacion, '07'), annulled ('05') or deleted while no expense settlement holds them. ESTADO is the state's code, TIPO_ESTADO its name (the help desk's own); FECHA_FIN_TECNICO is 1900-01-01 while there is none.</summary>
 Public Class IncidenteTicket_BL
 
     Private Const Consulta As String = "SELECT a.ticket AS ""TICKET"", emp.empresa AS ""EMPRESA"", s.sucursal AS ""SUCURSAL"", su.idzona AS ""ZONA"", a.grupo AS ""GRUPO"", " &
         "p.persona AS ""EMPLEADO"", i.tipo_incidente AS ""TIPO_INCIDENTE"", a.fecha_emision AS ""FECHA_EMISION"", a.descripcion_fecha_emision AS ""DESCRIPCION_FECHA_EMISION"", " &
         "a.fecha_aceptacion_solic AS ""FECHA_ACEPTACION_SOLIC"", a.descripcion_aceptacion_solic AS ""DESCRIPCION_ACEPTACION_SOLIC"", a.fecha_estimada_fin AS ""FECHA_ESTIMADA_FIN"", " &
-        "COALESCE(a.fecha_fin_tecnico, '1900-01-01') AS ""FECHA_FIN_TECNICO"", a.descripcion_fin_tecnico AS ""DESCRIPCION_FIN_TECNICO"", a.codigo_estado AS ""ESTADO"", CASE a.codigo_estado WHEN '06' THEN 'EMITIDO' WHEN '04' THEN 'ACEPTADO' " &
+        "COALESCE(a.fecha_fin_tecnico, '1900-01-01') AS ""FECHA_FIN_TECNICO"", a.descripcion_fin_tecnico AS ""DESCRIPCION_FIN_TECNICO"", a.codigo_estado AS ""ESTADO"", CASE a.codigo_estado WHEN '06' THEN 'EMITIDO' " &
         "WHEN '10' THEN 'ATENDIDO' WHEN '07' THEN 'CONFORME' WHEN '05' THEN 'ANULADO' END AS ""TIPO_ESTADO"", " &
         "a.idliquidacion, a.idauditoria AS ""IDAUDITORIA"" FROM incidente_ticket a LEFT JOIN empresa emp ON emp.idempresa = a.idempresa " &
         "LEFT JOIN m_sucursales s ON s.idsucursal = a.idsucursal LEFT JOIN sucursales_ubicacion su ON su.idsucursal = a.idsucursal LEFT JOIN persona p ON p.idpersona = a.idpersona " &
@@ -31,20 +30,18 @@ Public Class IncidenteTicket_BL
             "@p", IdPersona, "@g", Grupo, "@d", Descripcion, "@u", Datos.Usuario(), "@aud", Datos.Auditar(0, "CREACION"))
     End Function
 
-    ''' <summary>The technician accepts the open ticket ('06' to '04') or, once accepted, finishes it ('04' to '10'); False when
-    ''' the ticket is not in the state the step needs.</summary>
+    ''' <summary>The technician's attention finishes the open ticket ('06' to '10'): fin tecnico with its description; False when
+    ''' the ticket is not open.</summary>
     Public Shared Function Atender(ByVal Ticket As Integer, ByVal Descripcion As String) As Boolean
-        Return Datos.Ejecutar("UPDATE incidente_ticket SET fecha_aceptacion_solic = CASE WHEN codigo_estado = '06' THEN CURRENT_TIMESTAMP ELSE fecha_aceptacion_solic END, " &
-            "descripcion_aceptacion_solic = CASE WHEN codigo_estado = '06' THEN @d ELSE descripcion_aceptacion_solic END, " &
-            "fecha_fin_tecnico = CASE WHEN codigo_estado = '04' THEN CURRENT_TIMESTAMP ELSE fecha_fin_tecnico END, " &
-            "descripcion_fin_tecnico = CASE WHEN codigo_estado = '04' THEN @d ELSE descripcion_fin_tecnico END, tec_responsable = COALESCE(tec_responsable, @u), " &
-            "codigo_estado = CASE WHEN codigo_estado = '06' THEN '04' ELSE '10' END WHERE ticket = @t AND codigo_estado IN ('06', '04')",
-            "@d", Descripcion, "@u", Datos.Usuario(), "@t", Ticket) > 0
+        Return Datos.Ejecutar("UPDATE incidente_ticket SET fecha_fin_tecnico = CURRENT_TIMESTAMP, descripcion_fin_tecnico = @d, tec_responsable = COALESCE(tec_responsable, @u), " &
+            "codigo_estado = '10' WHERE ticket = @t AND codigo_estado = '06'", "@d", Descripcion, "@u", Datos.Usuario(), "@t", Ticket) > 0
     End Function
 
-    ''' <summary>The store's conformity with the technician's work closes the ticket ('10' to '07'); False when it is not finished.</summary>
-    Public Shared Function Conformidad(ByVal Ticket As Integer) As Boolean
-        Return Datos.Ejecutar("UPDATE incidente_ticket SET codigo_estado = '07' WHERE ticket = @t AND codigo_estado = '10'", "@t", Ticket) > 0
+    ''' <summary>The store's conformity with the technician's work (aceptacion: its date and description) closes the ticket ('10' to '07');
+    ''' False when the technician has not finished it.</summary>
+    Public Shared Function Conformidad(ByVal Ticket As Integer, ByVal Descripcion As String) As Boolean
+        Return Datos.Ejecutar("UPDATE incidente_ticket SET fecha_aceptacion_solic = CURRENT_TIMESTAMP, descripcion_aceptacion_solic = @d, codigo_estado = '07' " &
+            "WHERE ticket = @t AND codigo_estado = '10'", "@d", Descripcion, "@t", Ticket) > 0
     End Function
 
     Public Shared Function Anula(ByVal Ticket As Integer, ByVal IdAuditoria As Integer) As Boolean

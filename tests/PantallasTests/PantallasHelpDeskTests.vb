@@ -28,13 +28,11 @@ Public Class PantallasHelpDeskTests
             lista.MdiParent = mdi
             lista.Show()
             Dim ticket = IncidenteTicket_BL.Nuevo(1, 0, "SOPORTE", "El lector no lee")
-            Grabar(ticket, "", True)     ' no conformity before the technician is done
-            Grabar(ticket, "Se revisa el lector", False)
             Grabar(ticket, "Lector cambiado", False)
-            Grabar(ticket, "", True)
+            Grabar(ticket, "Lee bien", True)
             lista.Actualizar()
             Dim fila = DirectCast(Ctl(lista, "gcPrincipal").DataSource, DataTable).Select("TICKET = " & ticket)(0)
-            Assert.Equal({"07", "CONFORME", "Lector cambiado"}, {fila("ESTADO"), fila("TIPO_ESTADO"), fila("DESCRIPCION_FIN_TECNICO")})
+            Assert.Equal({"07", "CONFORME", "Lector cambiado", "Lee bien"}, {fila("ESTADO"), fila("TIPO_ESTADO"), fila("DESCRIPCION_FIN_TECNICO"), fila("DESCRIPCION_ACEPTACION_SOLIC")})
             Assert.Equal(Today, CDate(fila("FECHA_FIN_TECNICO")).Date)
         End Using
     End Sub

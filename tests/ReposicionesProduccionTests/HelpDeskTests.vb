@@ -1,4 +1,4 @@
-''' <summary>A store's help desk ticket: opened, accepted, finished by the technician, closed by the store's conformity.</summary>
+''' <summary>A store's help desk ticket: opened, attended by the technician, closed by the store's conformity.</summary>
 Public Class HelpDeskTests
 
     Public Sub New()
@@ -16,18 +16,17 @@ Public Class HelpDeskTests
         Dim abierto = Fila(ticket)
         Assert.Equal({"06", "EMITIDO"}, {abierto("ESTADO"), abierto("TIPO_ESTADO")})
         Assert.Equal(1900, CDate(abierto("FECHA_FIN_TECNICO")).Year)
-        Assert.False(IncidenteTicket_BL.Conformidad(ticket))
+        Assert.False(IncidenteTicket_BL.Conformidad(ticket, "antes de tiempo"))
         Assert.Equal(CDate(abierto("FECHA_EMISION")).AddDays(tipo.Dias_estimados).Date, CDate(abierto("FECHA_ESTIMADA_FIN")).Date)
 
-        Assert.True(IncidenteTicket_BL.Atender(ticket, "Se revisa el cable"))
-        Assert.Equal("Se revisa el cable", Fila(ticket)("DESCRIPCION_ACEPTACION_SOLIC"))
         Assert.True(IncidenteTicket_BL.Atender(ticket, "Cable cambiado"))
         Dim atendido = Fila(ticket)
         Assert.Equal("10", atendido("ESTADO"))
         Assert.Equal(Today, CDate(atendido("FECHA_FIN_TECNICO")).Date)
         Assert.False(IncidenteTicket_BL.Atender(ticket, "otra vez"))
-        Assert.True(IncidenteTicket_BL.Conformidad(ticket))
-        Assert.Equal({"07", "CONFORME"}, {Fila(ticket)("ESTADO"), Fila(ticket)("TIPO_ESTADO")})
+        Assert.True(IncidenteTicket_BL.Conformidad(ticket, "Imprime bien"))
+        Dim conforme = Fila(ticket)
+        Assert.Equal({"07", "CONFORME", "Imprime bien"}, {conforme("ESTADO"), conforme("TIPO_ESTADO"), conforme("DESCRIPCION_ACEPTACION_SOLIC")})
 
         Assert.True(IncidenteTicket_BL.Eliminar(ticket))
         Assert.Empty(IncidenteTicket_BL.Listar_IncidenteTicket(Today, Today).Select("TICKET = " & ticket))
