@@ -627,6 +627,7 @@ namespace DevExpress.XtraEditors
             var content = PopupContent;
             if (content == null || IsPopupOpen || !RaiseQueryPopUp() || IsPopupOpen) return; // a QueryPopUp handler may have shown it already
             content.Visible = true;
+            content.Location = Point.Empty; // Mono's host keeps the control where its form had it (a blank band above it)
             drop = new ToolStripDropDown { AutoClose = Properties.CloseOnOuterMouseClick, Padding = Padding.Empty };
             var host = new ToolStripControlHost(content) { AutoSize = false, Size = content.Size, Margin = Padding.Empty, Padding = Padding.Empty };
             drop.Items.Add(host);
