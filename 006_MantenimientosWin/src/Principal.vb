@@ -96,7 +96,7 @@ Public Class Principal
             modulo.SetValue(pantalla, If(modulo.PropertyType.IsEnum, [Enum].ToObject(modulo.PropertyType, opcion.IdModulo), CInt(opcion.IdModulo)))
         End If
         If Not Preparar(pantalla) Then
-            pantalla.Dispose()
+            If instancia Is Nothing Then pantalla.Dispose()
             Return Nothing
         End If
         Abrir_Formulario.LlamarForm(pantalla, Me, False, Nothing)
