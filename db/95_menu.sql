@@ -221,8 +221,6 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (219, 'Saldos Iniciales', 171, 'AperturarSaldosIniciales', 48, 28),
 (220, 'Saldos Iniciales', 171, 'SaldosInicialesEdit', 49, 28),
 (221, 'Separaciones', 171, 'Separaciones', 50, 28),
-(222, 'Sub Linea', 171, 'Man_Familia_Grupo_Edit', 51, 28),
-(223, 'Sub Linea', 171, 'Man_Familia_SubGrupo_Edit', 52, 28),
 (224, 'Tipo Despacho', 171, 'TipoDespacho', 53, 28),
 (225, 'Tipo Doc.', 171, 'Man_Tipo_Identidad_Edit', 54, 28),
 (226, 'Toma de Inventario', 171, 'InventarioEdit', 55, 28),
