@@ -1,3 +1,4 @@
+Imports System.Data.SqlClient
 Imports System.Drawing
 Imports System.Reflection
 Imports System.Windows.Forms
@@ -38,6 +39,46 @@ Public Class MenuPrincipalTests
             ' Its zones are loaded: the list a new salesperson's zone is chosen from.
             Dim zona As Object = vendedor.Controls.Find("cbZona", True).Single()
             Assert.NotNull(zona.Properties.DataSource)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaTomaDeInventarioSeEligeDeLaListaYLaPantallaLaCarga()
+        Ejecutar("INSERT INTO toma_inventario (codigo_inventario, codigo_almacen, fecha, glosa, codigo_estado) VALUES (9901, '7', @f, 'CONTEO MENU', '01')", "@f", Now.Date)
+        Try
+            Dim reloj As New Timer With {.Interval = 300}
+            AddHandler reloj.Tick,
+                Sub()
+                    Dim lista = Application.OpenForms.OfType(Of DevExpress.XtraEditors.XtraForm).FirstOrDefault(Function(f) f.Modal)
+                    If lista Is Nothing Then Return
+                    reloj.Stop()
+                    Dim vista As Object = lista.Controls.OfType(Of DevExpress.XtraGrid.GridControl).Single().MainView
+                    For i = 0 To vista.RowCount - 1
+                        If CInt(vista.GetDataRow(i)("id_registro")) = 9901 Then vista.FocusedRowHandle = i
+                    Next
+                    lista.Controls.OfType(Of FlowLayoutPanel).Single().Controls.OfType(Of DevExpress.XtraEditors.SimpleButton).Single(Function(b) b.Text = "Aceptar").PerformClick()
+                End Sub
+            reloj.Start()
+            Using principal As New Principal
+                principal.Show()
+                Dim toma As InventarioEdit = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "InventarioEdit"))
+                reloj.Dispose()
+                Assert.Equal(9901, toma.Id_Registro)
+                Assert.Equal(7, toma.Codigo_Almacen)
+            End Using
+        Finally
+            Ejecutar("DELETE FROM toma_inventario WHERE codigo_inventario = 9901")
+        End Try
+    End Sub
+
+    ''' <summary>Runs the statement on the program's connection; values come in name/value pairs.</summary>
+    Private Sub Ejecutar(sql As String, ParamArray valores() As Object)
+        Using cn As New SqlConnection(General.Conexion()), cmd As New SqlCommand(sql, cn)
+            For i = 0 To valores.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(valores(i)), valores(i + 1))
+            Next
+            cn.Open()
+            cmd.ExecuteNonQuery()
         End Using
     End Sub
 
