@@ -26,10 +26,17 @@ Public Class ArchivoYVentasBITests
             .IdUbicacion = CInt(Valor("INSERT INTO archivo_ubicacion (ubicacion) VALUES (@n) RETURNING idubicacion", "@n", "UBICACION " & marca))}
         Dim BL As New RegistroDocumentos_BL
         BL.nuevo(BE, Nothing)
-        Dim fila = BL.traerTodoDocumentoRegistro().Select("idarchivo = " & BE.IdArchivo)(0)
-        Assert.Equal({"ALMACEN ", "ZONA ", "AREA ", "FILA ", "UBICACION "}.Select(Function(n) n & marca),
-                     {"ubicacion_almacen", "ubicacion_zona", "ubicacion_area", "ubicacion_fila", "ubicacion"}.Select(Function(c) CStr(fila(c))))
-        BL.eliminar(BE.IdArchivo)
+        Try
+            Dim fila = BL.traerTodoDocumentoRegistro().Select("idarchivo = " & BE.IdArchivo)(0)
+            Assert.Equal({"ALMACEN ", "ZONA ", "AREA ", "FILA ", "UBICACION "}.Select(Function(n) n & marca),
+                         {"ubicacion_almacen", "ubicacion_zona", "ubicacion_area", "ubicacion_fila", "ubicacion"}.Select(Function(c) CStr(fila(c))))
+        Finally
+            Valor("DELETE FROM registro_documentos WHERE idarchivo = @id", "@id", BE.IdArchivo)
+            For Each t In {"almacen", "zona", "area", "fila"}
+                Valor("DELETE FROM archivo_ubicacion_" & t & " WHERE ubicacion_" & t & " LIKE @m", "@m", "% " & marca)
+            Next
+            Valor("DELETE FROM archivo_ubicacion WHERE ubicacion LIKE @m", "@m", "% " & marca)
+        End Try
     End Sub
 
     <Fact>
