@@ -23,7 +23,27 @@ Public Class DocumentoVenta_BL
         "d.flag_consignacion, d.flag_dscto_preferencial, d.idliquidacion, COALESCE(d.codigo_unimed_sunat, 'NIU') AS codigo_unimed_sunat, d.codigogs1 AS codigoGS1, " &
         "p.codigo_padre, COALESCE(p.codigo_amarre, '') AS codigo_amarre, p.flag_no_kardex, p.flag_donacion, p.codigotemporada AS TemporadaIdItem, 0 AS TipoCompraIdItem, d.precio_unitario_real AS Precio, " &
         "CAST(0 AS numeric(18,4)) AS Oferta, d.porcentaje_descuento AS Dscto, d.porcentaje_descuento, d.porcentaje_descuento AS porc_descuento_back, CAST('N' AS varchar(1)) AS flag_dscto, " &
-        "d.costo_unitario AS costo_movimientod, d.costo_unitario AS costo_unitariod, CASE WHEN d.flag_inafecto = 'S' THEN '0' ELSE '1' END AS flag_igv, CAST(0 AS numeric(18,4)) AS stock, CAST(NULL AS numeric(18,4)) AS stock_fecha " &
+        "d.costo_unitario AS costo_movimientod, d.costo_unitario AS costo_unitariod, CASE WHEN d.flag_inafecto = 'S' THEN '0' ELSE '1' END AS flag_igv, CAST(0 AS numeric(18,4)) AS stock, CAST(NULL AS numeric(18,4)) AS stock_fecha, " &
+        "CAST('NO' AS varchar(2)) AS ""En Oferta"", CAST(0 AS numeric(18,2)) AS ImporteDscto, CAST('' AS varchar(250)) AS glosa_descuento1, CAST('' AS varchar(250)) AS glosa_descuento2, " &
+        "0 AS P_2X1, 0 AS P_3X1, 0 AS P_4X1, 0 AS P_3X2, 0 AS P_4X2, 0 AS P_4X3, CAST(0 AS numeric(18,2)) AS total_afecto, CAST(0 AS numeric(18,2)) AS total_inafecto, CAST(NULL AS varchar(1)) AS PrecioEditado, " &
+        "CAST('' AS varchar(2)) AS PRO_2x1, CAST('' AS varchar(2)) AS PRO_3x1, CAST('' AS varchar(2)) AS PRO_3x2, CAST('' AS varchar(2)) AS PRO_4x1, " &
+        "CAST('' AS varchar(2)) AS PRO_4x2, CAST('' AS varchar(2)) AS PRO_4x3, CAST('' AS varchar(2)) AS ORD2, CAST('' AS varchar(2)) AS ORD3, " &
+        "CAST('' AS varchar(2)) AS ORD4, CAST('' AS varchar(2)) AS PRO2, CAST('' AS varchar(2)) AS PRO3, CAST('' AS varchar(2)) AS PRO4, " &
+        "CAST('' AS varchar(2)) AS PRO2DO, CAST('' AS varchar(2)) AS PRO2DO_1, CAST('' AS varchar(2)) AS PRO2DO_2, CAST(0 AS numeric(18,4)) AS P_2, " &
+        "CAST(0 AS numeric(18,4)) AS P_3, CAST(0 AS numeric(18,4)) AS P_4, CAST(0 AS numeric(18,4)) AS P2DO, 0 AS idmotor_2x1, " &
+        "CAST(0 AS numeric(18,4)) AS proc_descuento_2x1, CAST(0 AS numeric(18,4)) AS descuento_2x1, CAST('' AS varchar(250)) AS glosa_descuento_2x1, " &
+        "0 AS idmotor_3x1, CAST(0 AS numeric(18,4)) AS proc_descuento_3x1, CAST(0 AS numeric(18,4)) AS descuento_3x1, " &
+        "CAST('' AS varchar(250)) AS glosa_descuento_3x1, 0 AS idmotor_4x1, CAST(0 AS numeric(18,4)) AS proc_descuento_4x1, " &
+        "CAST(0 AS numeric(18,4)) AS descuento_4x1, CAST('' AS varchar(250)) AS glosa_descuento_4x1, 0 AS idmotor_3x2, " &
+        "CAST(0 AS numeric(18,4)) AS proc_descuento_3x2, CAST(0 AS numeric(18,4)) AS descuento_3x2, CAST('' AS varchar(250)) AS glosa_descuento_3x2, " &
+        "0 AS idmotor_4x2, CAST(0 AS numeric(18,4)) AS proc_descuento_4x2, CAST(0 AS numeric(18,4)) AS descuento_4x2, " &
+        "CAST('' AS varchar(250)) AS glosa_descuento_4x2, 0 AS idmotor_4x3, CAST(0 AS numeric(18,4)) AS proc_descuento_4x3, " &
+        "CAST(0 AS numeric(18,4)) AS descuento_4x3, CAST('' AS varchar(250)) AS glosa_descuento_4x3, 0 AS idmotor_2, " &
+        "CAST(0 AS numeric(18,4)) AS proc_descuento_2, CAST(0 AS numeric(18,4)) AS descuento_2, CAST('' AS varchar(250)) AS glosa_descuento_2, 0 AS idmotor_3, " &
+        "CAST(0 AS numeric(18,4)) AS proc_descuento_3, CAST(0 AS numeric(18,4)) AS descuento_3, CAST('' AS varchar(250)) AS glosa_descuento_3, 0 AS idmotor_4, " &
+        "CAST(0 AS numeric(18,4)) AS proc_descuento_4, CAST(0 AS numeric(18,4)) AS descuento_4, CAST('' AS varchar(250)) AS glosa_descuento_4, 0 AS idmotor_2DO, " &
+        "CAST(0 AS numeric(18,4)) AS proc_descuento_2DO, CAST(0 AS numeric(18,4)) AS proc_descuento_2DO_Motor, CAST(0 AS numeric(18,4)) AS descuento_2DO, " &
+        "CAST('' AS varchar(250)) AS glosa_descuento_2DO " &
         "FROM detalle_documento d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto"
 
     Friend Const Movimientos As String = "SELECT m.idtransaccion, m.idtransaccion AS codigo_movimiento_caja, m.secuencia_movimiento, m.secuencia_movimiento AS movimiento, m.fecha, m.codigo_forma_pagoventa, f.forma_pagoventa, " &
@@ -225,9 +245,11 @@ Public Class DocumentoVenta_BL
         Return Listar_Todos_Detalles(Codigo_Movimiento_Caja)
     End Function
 
-    ''' <summary>The sale grid empty, with its columns.</summary>
+    ''' <summary>The sale grid empty, with its columns; secuencia is text, as the quick sale clears it ("") while it groups promotions.</summary>
     Public Shared Function Listar_Todos_Detalles_Vacio() As DataTable
-        Return Listar_Todos_Detalles(-1)
+        Dim dt = Listar_Todos_Detalles(-1)
+        dt.Columns("secuencia").DataType = GetType(String)
+        Return dt
     End Function
 
     Public Shared Function Listar_Todos_Detalles_Descuentos(ByVal Codigo_Movimiento_Caja As Object) As DataTable
@@ -260,8 +282,8 @@ Public Class DocumentoVenta_BL
 
     ''' <summary>The lines of the document that can still be returned (cantidad less what credit notes returned).</summary>
     Public Shared Function ListaDetalleNotaCredito(ByVal Idtransaccion As Object) As DataTable
-        Return Datos.Tabla("SELECT x.*, x.cantidad - x.cantidad_devuelta AS cantidad_disponible, x.cantidad - x.cantidad_devuelta AS saldo, CAST(0 AS numeric(18,2)) AS total_afecto, " &
-                           "CAST(0 AS numeric(18,2)) AS total_inafecto, CAST('' AS varchar(10)) AS cant_devolver, CAST(0 AS numeric(18,4)) AS cantidad_new, " &
+        Return Datos.Tabla("SELECT x.*, x.cantidad - x.cantidad_devuelta AS cantidad_disponible, x.cantidad - x.cantidad_devuelta AS saldo, " &
+                           "CAST('' AS varchar(10)) AS cant_devolver, CAST(0 AS numeric(18,4)) AS cantidad_new, " &
                            "CAST('' AS varchar(50)) AS codigo_producto_new, CAST('' AS varchar(250)) AS producto_new FROM (" & Lineas & " WHERE d.idtransaccion = @id) x " &
                            "WHERE x.cantidad - x.cantidad_devuelta > 0 ORDER BY x.secuencia", "@id", CInt(Val(If(Idtransaccion, 0))))
     End Function
