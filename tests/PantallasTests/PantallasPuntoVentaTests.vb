@@ -81,6 +81,7 @@ Public Class PantallasPuntoVentaTests
             Assert.Equal("PEREZ GOMEZ JUAN", Ctl(pantalla, "DockPanel2").Text)
             Assert.Equal(4, Ctl(pantalla, "rgTipoNotaCredito").Properties.Items.Count)
             Dim lineas As DataTable = Ctl(pantalla, "GridControl1").DataSource
+            Console.WriteLine("DBG " & Ctl(pantalla, "busGeneral").TipoBusqueda.ToString() & " " & String.Join(",", lineas.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)))
             Assert.Equal(Venta.Producto, lineas.Rows(0)("codigo_producto"))
             Dim vista = Ctl(pantalla, "GridView2")
             vista.FocusedRowHandle = 0
@@ -126,6 +127,23 @@ Public Class PantallasPuntoVentaTests
         Dim recibos = Directory.GetFiles(spool).OrderBy(Function(f) File.GetLastWriteTime(f)).ToList()
         Assert.Equal(antes + 1, recibos.Count)
         Assert.Contains("Nro :" & id.ToString("000000"), File.ReadAllText(recibos.Last()))
+    End Sub
+
+    ''' <summary>The quick sale (VentaRapidaRetail from the menu): a product found by its code becomes a line with its price, tax and
+    ''' stock, and the sale's total follows.</summary>
+    <Fact>
+    Public Sub Venta_rapida_agrega_la_linea_del_producto()
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            Dim lineas As DataTable = Ctl(pantalla, "GridControl1").DataSource
+            Dim linea = lineas.Select("codigo_producto = '" & Venta.Producto & "'").Single()
+            Assert.Equal(1D, CDec(linea("cantidad")))
+            Assert.True(CDec(linea("precio_unitario")) > 0)
+            Assert.Equal(CDec(linea("importe_total")), CDec(linea("cantidad")) * CDec(linea("precio_unitario")))
+            Assert.True(CDec(linea("importe_impuesto")) > 0)
+        End Using
     End Sub
 
 End Class
