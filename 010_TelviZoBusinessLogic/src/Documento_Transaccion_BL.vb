@@ -46,15 +46,19 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>Wholesale documents of the period (dates unset: all) with their balance; Filtro is given SQL over a (document),
     ''' b (persona), c (documento), f (forma_pago), j (orden_distribucion). The flags of the longer form keep only the documents
-    ''' with a balance (Con_Saldo), without one (Cancelados) or all. flag_periodo_cerrado: the sales book's period of the document
-    ''' is closed; ok is the unticked Boolean mark of the lists that pick documents.</summary>
+    ''' with a balance (Con_Saldo), without one (Cancelados) or all. With what posting the sales reads: flag_pos, flag_notacredito,
+    ''' porc_impuesto, the branch's centro_costo, idvoucher_cobranza, flag_periodo_cerrado (the sales book's period of the document is
+    ''' closed; no points are paid on these documents); ok is the unticked Boolean mark of the lists that pick documents.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String, Optional ByVal FechaCorte As Object = Nothing,
                                                  Optional ByVal Cancelados As Boolean = False, Optional ByVal Con_Saldo As Boolean = False, Optional ByVal Todos As Boolean = False,
                                                  Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False) As DataTable
         Dim saldo = If(Con_Saldo, " WHERE a.saldo <> 0", If(Cancelados, " WHERE a.saldo = 0", ""))
-        Return Datos.Booleano(Datos.Tabla("SELECT a.*, COALESCE((SELECT k.flag_cerrado FROM libro_contable_cierre k JOIN libro_contable_detalle l ON l.codigo_libro = k.codigo_libro " &
+        Return Datos.Booleano(Datos.Tabla("SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, s.centro_costo, 0 AS puntos_aplicados, " &
+                           "COALESCE((SELECT MAX(y.idvoucher_cobranza) FROM movimiento_documento y WHERE y.idtransaccion = a.idtransaccion AND y.codigo_estado <> '05'), 0) AS idvoucher_cobranza, " &
+                           "COALESCE((SELECT k.flag_cerrado FROM libro_contable_cierre k JOIN libro_contable_detalle l ON l.codigo_libro = k.codigo_libro " &
                            "AND l.concepto = 'REGISTRO DE VENTAS' WHERE k.anio = EXTRACT(YEAR FROM a.fecha_documento) AND k.mes = EXTRACT(MONTH FROM a.fecha_documento) LIMIT 1), 'N') AS flag_periodo_cerrado FROM (" &
-                           Cartera & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & ") a ORDER BY a.fecha_documento DESC, a.idtransaccion DESC",
+                           Cartera & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & ") a " &
+                           "JOIN cabecera_documento x ON x.idtransaccion = a.idtransaccion LEFT JOIN m_sucursales s ON s.idsucursal = x.idsucursal ORDER BY a.fecha_documento DESC, a.idtransaccion DESC",
                            "@ini", FechaIni, "@fin", FechaFin), "ok")
     End Function
 
@@ -64,10 +68,15 @@ Public Class Documento_Transaccion_BL
                            " ORDER BY a.fecha_cobranza, a.idtransaccion", "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
+    ''' <summary>Lines of the document, with the sales account of the product's accounting line in the plan of the document's year
+    ''' (cuenta_vta) and no account of the line's own (cuenta), which posting the sales reads.</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal IdTransaccion As Object) As DataTable
         Return Datos.Tabla("SELECT a.idtransaccion, a.secuencia, a.codigo_producto, COALESCE(a.producto, p.producto) AS producto, p.codigo_unimed, a.cantidad, a.cantidad_regalo, " &
                            "a.precio_unitario, a.porcentaje_descuento AS porc_descuento, a.importe_descuento AS descuento, a.importe_subtotal, a.importe_impuesto, a.importe_total, " &
-                           "a.flag_inafecto, a.costo_unitario, a.idtransaccion_percepcion, r.documento, r.fecha_documento, a.porc_percepcion, a.importe_percepcion FROM detalle_documento a " &
+                           "a.flag_inafecto, a.costo_unitario, a.idtransaccion_percepcion, r.documento, r.fecha_documento, a.porc_percepcion, a.importe_percepcion, " &
+                           "(SELECT lc.cuenta_vta FROM linea_contable_cuenta lc JOIN cabecera_documento h ON h.idtransaccion = a.idtransaccion WHERE lc.tipo_producto = p.tipo_producto " &
+                           "AND lc.idplancontable = (SELECT MAX(pc.idplancontable) FROM plan_contable pc WHERE pc.anio = EXTRACT(YEAR FROM h.fecha_documento))) AS cuenta_vta, " &
+                           "CAST(NULL AS varchar(20)) AS cuenta FROM detalle_documento a " &
                            "LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto LEFT JOIN cabecera_documento r ON r.idtransaccion = a.idtransaccion_percepcion WHERE a.idtransaccion = @id ORDER BY a.secuencia",
                            "@id", CInt(Val(If(IdTransaccion, 0))))
     End Function

@@ -31,6 +31,8 @@ Public Class FinanzasContabilidadTests
         Dim doc = ventas.Rows(0)
         Dim fecha = CDate(doc("fecha_documento"))
         Assert.Equal(Libro_Contable_Cierre_Anio_BL.Obtener_Periodo_Cerrado(fecha.Year, fecha.Month, "VE"), doc("flag_periodo_cerrado"))
+        Assert.Equal(CStr(doc("codigo_documento")) = "003", doc("flag_notacredito") = "S")
+        Assert.True(CDec(doc("porc_impuesto")) >= 0 AndAlso CInt(doc("idvoucher_cobranza")) >= 0 AndAlso CDec(doc("puntos_aplicados")) = 0)
         Assert.Equal("VE", Libro_Contable_BL.Obtener_Detalles("REGISTRO DE VENTAS").Codigo_Libro)
     End Sub
 
