@@ -518,6 +518,7 @@ namespace DevExpress.XtraBars
         BarManager manager;
         public BarDockControl() { Size = Size.Empty; }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
+        internal bool Wrapping;
         public BarManager Manager { get => manager; set { manager = value; if (value != null && !value.DockControls.Contains(this)) value.DockControls.Add(this); } }
 
         protected override void OnCreateControl()
@@ -646,16 +647,43 @@ namespace DevExpress.XtraBars
             else
             {
                 dock.Height = Math.Max(dock.Height, total);
+                int oneRow = dock.Height;
                 dock.Resize += (s, e) => Wrap(dock);
+                foreach (var ts in dock.Controls.OfType<ToolStrip>()) ts.Layout += (s, e) => Wrap(dock); // items shown or hidden later
                 Wrap(dock);
+                if (dock.Height > oneRow) MakeRoom(dock, dock.Height - oneRow);
             }
             dock.ResumeLayout();
+        }
+
+        /// <summary>The form grows by the rows a bar wraps onto, and its placed controls keep clear of the bar.</summary>
+        static void MakeRoom(BarDockControl dock, int rows)
+        {
+            if (!(dock.Parent is Form form)) return;
+            bool placed = false;
+            foreach (Control c in form.Controls)
+            {
+                if (c is BarDockControl || c.Dock != DockStyle.None) continue;
+                placed = true;
+                bool top = (c.Anchor & AnchorStyles.Top) != 0, bottom = (c.Anchor & AnchorStyles.Bottom) != 0;
+                if (dock.Dock == DockStyle.Top ? !top : !bottom) continue; // the growth moves them, or they stay clear
+                if (dock.Dock == DockStyle.Top) c.Top += rows;
+                else if (!top) c.Top -= rows;
+                if (top && bottom) c.Height -= rows;
+            }
+            if (placed) form.Height += rows;
         }
 
         /// <summary>A bar whose items don't fit the form's width shows them on more rows instead of in its overflow.</summary>
         static void Wrap(BarDockControl dock)
         {
-            if (dock.Width <= 0) return;
+            if (dock.Width <= 0 || dock.Wrapping) return;
+            dock.Wrapping = true;
+            try { WrapBars(dock); } finally { dock.Wrapping = false; }
+        }
+
+        static void WrapBars(BarDockControl dock)
+        {
             int height = 0;
             foreach (var ts in dock.Controls.OfType<ToolStrip>())
             {
