@@ -84,7 +84,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (5138, 'codigo_producto', 'producto', 'Productos', 'SELECT * FROM busqueda_producto a'),
     (5139, 'area_trabajo', 'descripcion', 'Areas de trabajo', 'SELECT a.area_trabajo, a.descripcion, a.abreviado FROM m_area_trabajo a WHERE a.codigo_estado = ''01'''),
     (5140, 'iditem', 'item', 'Items de características', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.caracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'''),
-    (5141, 'idmovimiento', 'movimiento_almacen', 'Movimientos de almacén', 'SELECT a.idmovimiento, a.idmovimiento AS codigo_movimiento, a.movimiento_almacen, a.abreviado, a.entrada_salida, a.flag_ajuste, a.flag_compra, a.flag_transferencia FROM almacen_movimiento a WHERE a.codigo_estado = ''01'''),
+    (5141, 'idmovimiento', 'movimiento_almacen', 'Movimientos de almacén', 'SELECT a.idmovimiento, a.idmovimiento AS codigo_movimiento, a.movimiento_almacen, a.abreviado, a.entrada_salida, a.flag_ajuste, a.flag_compra, a.flag_transferencia, a.flag_sucursal, a.flag_auxiliar, a.tipo_persona, a.flag_establecimiento, a.idmovimiento_inverso FROM almacen_movimiento a WHERE a.codigo_estado = ''01'''),
     (5142, 'idpersona', 'persona', 'Vendedores', 'SELECT * FROM busqueda_persona a WHERE a.tipo_persona = 3'),
     (5146, 'codigo_producto', 'producto', 'Productos', 'SELECT * FROM busqueda_producto a'),
     (5147, 'idalmacen', 'almacen', 'Almacenes', 'SELECT a.idalmacen, a.almacen, a.codigo_almacen, a.abreviado, a.direccion, a.idempresa, a.idsucursal, a.flag_ajuste, a.flag_transito FROM almacen a WHERE a.codigo_estado = ''01'''),

@@ -573,6 +573,10 @@ Partial Class FacturarGuias
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         ' Key and text columns of the lookups, as the sibling screens' designers give them.
+        Me.busCliente.CargarTodo = True
+        Me.busCliente2.CargarTodo = True
+        Me.busDocumento.CargarTodo = True
+        Me.cboVendedor.CargarTodo = True
         Me.busCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Entidad_SegunAcceso
         Me.busCliente2.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Entidad_SegunAcceso
         Me.busDocumento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.DOCUMENTO_EMISION

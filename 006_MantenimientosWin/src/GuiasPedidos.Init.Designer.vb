@@ -480,6 +480,13 @@ Partial Class GuiasPedidos
         Me.cbAlmacen.Properties.DisplayMember = "almacen"
         Me.cboEmpresas.Properties.ValueMember = "idempresa"
         Me.cboEmpresas.Properties.DisplayMember = "empresa"
+        Me.busCliente2.CargarTodo = True
+        Me.busAuxiliar.CargarTodo = True
+        Me.busMovimiento.CargarTodo = True
+        Me.cboAlmacenDestino.CargarTodo = True
+        Me.busTransportista.CargarTodo = True
+        Me.cboSucursal.CargarTodo = True
+        Me.cboEstablecimientos.CargarTodo = True
         Me.busCliente2.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Entidad_SegunAcceso
         Me.busAuxiliar.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Persona
         Me.busMovimiento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.MOVIMIENTO

@@ -296,11 +296,11 @@ Public Class Kardex_BL
         Return Datos.Ejecutar("UPDATE kardex SET flag_impreso = 'S' WHERE idkardex = @k", "@k", Id(IdKardex)) > 0
     End Function
 
-    ''' <summary>Stock of each product in the warehouse: R (real, all documents) or D (available: less the active separations).</summary>
+    ''' <summary>Stock of each product in the warehouse (stock, and cantidad as its callers read it): R (real, all documents) or D (available: less the active separations).</summary>
     Public Function StockActual(Optional ByVal TipoStock As Object = "R", Optional ByVal IdAlmacen As Object = 0) As DataTable
-        Return Datos.Tabla("SELECT d.codigo_producto, k.idalmacen, " & Stock & " - CASE WHEN @t = 'D' THEN COALESCE((SELECT SUM(s.cantidad) FROM separacion_stock_detalle s " &
+        Return Datos.Tabla("SELECT x.*, x.stock AS cantidad FROM (SELECT d.codigo_producto, k.idalmacen, " & Stock & " - CASE WHEN @t = 'D' THEN COALESCE((SELECT SUM(s.cantidad) FROM separacion_stock_detalle s " &
             "JOIN separacion_stock c ON c.idseparacion = s.idseparacion WHERE c.codigo_estado = '01' AND s.codigo_producto = d.codigo_producto AND c.idalmacen = k.idalmacen), 0) ELSE 0 END AS stock " &
-            Movs & " AND (@a = 0 OR k.idalmacen = @a) GROUP BY d.codigo_producto, k.idalmacen", "@t", CStr(If(TipoStock, "R")), "@a", Id(IdAlmacen))
+            Movs & " AND (@a = 0 OR k.idalmacen = @a) GROUP BY d.codigo_producto, k.idalmacen) x", "@t", CStr(If(TipoStock, "R")), "@a", Id(IdAlmacen))
     End Function
 
     Public Shared Function buscarStock(ByVal Codigo_Producto As Object, ByVal IdAlmacen As Object) As Decimal
