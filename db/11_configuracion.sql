@@ -17,7 +17,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.m_sucursales (
     sucursal varchar(150), abreviado varchar(50), nombre_tienda varchar(150), direccion1 varchar(250), direccion2 varchar(250), giro_rubro varchar(100),
     telefono varchar(50), idempresa int, idalmacen int, idalmacen_consignacion int, idalmacen_merma int, idcanal int, idlista int, idprecio int,
     centro_costo varchar(20), codigo_marca int, idtipo_sucursal int, tipo_sucursal int, codigo_punto_emision int, codigo_anexo varchar(20),
-    puerto_ticketera varchar(50), tipo_negocio varchar(50), flag_filtro_marca varchar(1) DEFAULT 'N', flag_factura_electronica varchar(1) DEFAULT 'S',
+    puerto_ticketera varchar(50), tipo_negocio varchar(50), flag_filtro_marca varchar(1) DEFAULT 'N', flag_factura_electronica varchar(1) DEFAULT '0',
     flag_matricial varchar(1) DEFAULT 'N', flag_doc_asincrono varchar(1) DEFAULT 'N', flag_consignacion varchar(1) DEFAULT 'N',
     metros_cuadrados numeric(18,2) DEFAULT 0, fecha_inicio timestamp, longitud_x numeric(18,8) DEFAULT 0, latitud_y numeric(18,8) DEFAULT 0,
     codigo_estado varchar(2) DEFAULT '01', idauditoria int DEFAULT 0);

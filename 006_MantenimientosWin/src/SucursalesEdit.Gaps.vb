@@ -35,7 +35,7 @@ Partial Public Class SucursalesEdit
             cboPuntoEmision.Codigo = BE.codigo_punto_emision
             cbMarca.EditValue = BE.codigo_marca
             chkMarca.EditValue = If(BE.flag_filtro_marca, "N")
-            chkCPE.Checked = (BE.flag_factura_electronica = "S")
+            chkCPE.Checked = (BE.flag_factura_electronica = "1")
             chkTermica.Checked = (BE.flag_matricial = "N")
             cbTipoSucursal.EditValue = BE.idtipo_sucursal
             chkConsignacion.EditValue = If(BE.FLAG_CONSIGNACION, "N")
@@ -93,7 +93,7 @@ Partial Public Class SucursalesEdit
             BE.codigo_punto_emision = Val(cboPuntoEmision.Codigo)
             BE.codigo_marca = Val(CStr(cbMarca.EditValue))
             BE.flag_filtro_marca = chkMarca.EditValue
-            BE.flag_factura_electronica = If(chkCPE.Checked, "S", "N")
+            BE.flag_factura_electronica = If(chkCPE.Checked, "1", "0")
             BE.flag_matricial = If(chkTermica.Checked, "N", "S")
             BE.idtipo_sucursal = Val(CStr(cbTipoSucursal.EditValue))
             BE.FLAG_CONSIGNACION = chkConsignacion.EditValue

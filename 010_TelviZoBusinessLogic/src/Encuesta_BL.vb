@@ -4,7 +4,7 @@ Public Class Encuesta_BL
 
     ''' <summary>The active questions of the branch (idencuesta, idpregunta, pregunta, idtipopregunta, orden).</summary>
     Public Shared Function Traer_Preguntas(ByVal IdEmpresa As Object, ByVal IdSucursal As Object) As DataTable
-        Return Datos.Tabla("SELECT idencuesta, idpregunta, pregunta, idtipopregunta, orden FROM encuesta_pregunta WHERE idempresa = @e " &
+        Return Datos.Tabla("SELECT idencuesta, idpregunta, pregunta, idtipopregunta, orden, rango, valor1, valor2 FROM encuesta_pregunta WHERE idempresa = @e " &
                            "AND (idsucursal = @s OR idsucursal = 0) AND codigo_estado = '01' ORDER BY idencuesta, orden", "@e", CInt(Val(If(IdEmpresa, 0))), "@s", CInt(Val(If(IdSucursal, 0))))
     End Function
 
