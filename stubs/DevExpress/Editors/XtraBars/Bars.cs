@@ -358,7 +358,9 @@ namespace DevExpress.XtraBars
             ed.EditValueChanged += (s, e) => EditValue = ((BaseEdit)s).EditValue;
             editors.Add(ed);
             ed.Width = link.Width > 0 ? link.Width : Width;
-            return new ToolStripControlHost(ed) { AutoSize = false, Width = ed.Width, Height = 22 };
+            var host = new ToolStripControlHost(ed) { AutoSize = false, Width = ed.Width, Height = 22 };
+            GC.SuppressFinalize(host); // a host the bar dropped must not, when finalized, take its editor out of a live tool strip (Mono fails doing so)
+            return host;
         }
 
         protected override void Update(ToolStripItem v, BarItemLink link)

@@ -629,6 +629,7 @@ namespace DevExpress.XtraEditors
             content.Visible = true;
             drop = new ToolStripDropDown { AutoClose = Properties.CloseOnOuterMouseClick, Padding = Padding.Empty };
             var host = new ToolStripControlHost(content) { AutoSize = false, Size = content.Size, Margin = Padding.Empty, Padding = Padding.Empty };
+            GC.SuppressFinalize(host); // the content outlives the host: a finalized host would dispose it (and Mono fails doing so)
             drop.Items.Add(host);
             drop.Closed += (s, e) => AfterClose();
             RaisePopup();

@@ -421,6 +421,16 @@ namespace DevExpress.XtraGrid.Views.Base
         /// <summary>The user edited a cell: CellValueChanging, the value goes to the row, CellValueChanged.</summary>
         internal void EditCell(int rowHandle, GridColumn column, object value)
         {
+            // A CellValueChanging handler that posts the row (UpdateCurrentRow) closes this same edit: it is not edited twice.
+            if (editing) return;
+            editing = true;
+            try { EditCellOnce(rowHandle, column, value); }
+            finally { editing = false; }
+        }
+        bool editing;
+
+        void EditCellOnce(int rowHandle, GridColumn column, object value)
+        {
             var ve = new DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs(value);
             ValidatingEditor?.Invoke(this, ve);
             if (!ve.Valid) { GridControl?.Display.ShowError(rowHandle, ve.ErrorText); return; }
