@@ -64,6 +64,9 @@ Partial Public Class Tran_Orden_Compra_Edit
             cbMoneda.Properties.DataSource = Varios_BL.ListaCBMonedas("", "")
             TB_UM = Unidad_Medida_BL.ListaCB()
             cbUM.DataSource = TB_UM
+            ' The withholding rate and base of the period, which calculaRetencion and a refused zero rate use.
+            tasa_retencion_igv = Parametro_BL.Obtener_Variable(Now.Year, Now.Month, "tasa_retencion_igv")
+            base_retencion_igv = Parametro_BL.Obtener_Variable(Now.Year, Now.Month, "base_retencion_igv")
 
             ' An id of 0 means a new order.
             If _Id_Registro = 0 Then 'Insert
@@ -73,6 +76,8 @@ Partial Public Class Tran_Orden_Compra_Edit
                 Tasa_IGV(CDate(deFechaEmision.EditValue).Year, CDate(deFechaEmision.EditValue).Month)
                 ' The order keeps the day's dollar sale rate (Validar_Cabecera refuses an order without one).
                 BE.Tipo_Cambio = Tipo_Cambio_BL.Obtener_TC_Venta("02", deFechaEmision.EditValue)
+                txtPorcRetencion.EditValue = tasa_retencion_igv
+                txtImporteRetencion.EditValue = 0
                 btnImprimir.Enabled = False
                 cbMoneda.EditValue = "01"
                 deFechaEntrega.EditValue = Now
@@ -98,6 +103,8 @@ Partial Public Class Tran_Orden_Compra_Edit
                 txtCondicionPago.EditValue = BE.Condicion_Pago
                 txtObs.EditValue = BE.Observacion
                 rgLocalExterior.EditValue = BE.Local_Exterior
+                txtPorcRetencion.EditValue = BE.porc_retencion
+                txtImporteRetencion.EditValue = BE.importe_retencion
                 ' For example, order 42 shows as "001-0000042".
                 Text = "Orden de Compra N° " + "001-" + BE.Numero_Orden.ToString("0000000")
                 TB = Compra_Orden_BL.Listar_Todos_Detalles(_Id_Registro)

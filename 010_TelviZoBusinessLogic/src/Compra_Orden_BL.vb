@@ -33,7 +33,10 @@ Public Class Compra_Orden_BL
         "b.idalmacen, b.fecha_entrega, b.centro_costo, b.partida, b.cuenta, b.idmaquinaria, b.idproyecto, " &
         "(SELECT SUM(z.cantidad_solicitada) FROM compras_orden_detalle_distribucion z WHERE z.idorden = b.idorden AND z.codigo_producto = b.codigo_producto) AS cantidad_distribuida, " &
         "sd.cantidad_solicitada, sd.cantidad_atendida AS cantidad_atendida_solicitud, sc.idauditoria AS idauditoria_solicitud, al.abreviado, pr.codigo_barras, " &
-        "pr.categoria, pr.linea, pr.precio AS pvp FROM compras_orden_detalle b LEFT JOIN almacen al ON al.idalmacen = b.idalmacen " &
+        "pr.categoria, pr.linea, pr.precio AS pvp, (SELECT MIN(c.codigo_compra) FROM producto_compra c WHERE c.codigo_producto = b.codigo_producto) AS codigo_compra, " &
+        "(SELECT MAX(pa.descripcion) FROM partida pa WHERE pa.partida = b.partida) AS nombre_partida, CAST(NULL AS varchar(250)) AS titulo_uso, 0 AS idauditoria_proforma, " &
+        "CAST(0 AS numeric(18,4)) AS cantidad_proforma, CAST(0 AS numeric(18,4)) AS cantidad_atendida_proforma, CAST(0 AS numeric(18,4)) AS cantidad_oc_solicitada, " &
+        "CAST(0 AS numeric(18,4)) AS cantidad_oc_proformada, CAST(0 AS numeric(18,4)) AS gm FROM compras_orden_detalle b LEFT JOIN almacen al ON al.idalmacen = b.idalmacen " &
         "LEFT JOIN producto pr ON pr.codigo_producto = b.codigo_producto LEFT JOIN compras_solicitud_detalle sd ON sd.idsolicitud = b.idsolicitud AND sd.codigo_producto = b.codigo_producto AND sd.idalmacen = b.idalmacen " &
         "LEFT JOIN compras_solicitud_cabecera sc ON sc.idsolicitud = b.idsolicitud"
 
