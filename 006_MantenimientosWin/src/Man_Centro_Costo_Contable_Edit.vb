@@ -78,8 +78,6 @@ Public Class Man_Centro_Costo_Contable_Edit
     Sub Inicio()
         Try
             ValidaUsuario()
-            If _Anio = 0 Then _Anio = Now.Year
-            If _IdPlanContable = 0 Then _IdPlanContable = Plan_Contable_BL.traerIDPlanContablePorEmpresaPorAnio()
 
             ' Only last-level accounts of the set chart and year are offered; a null
             ' flag_automatico counts as 'N', so those accounts stay in the list.

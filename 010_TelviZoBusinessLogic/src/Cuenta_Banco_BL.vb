@@ -49,6 +49,9 @@ Public Class Cuenta_Banco_BL
     Public Shared Function Nuevo(ByVal BE As Cuenta_Banco_BE) As Boolean
         Using l As New Datos.Lote()
             BE.IdAuditoria = l.Auditar(0, "CREACION")
+            ' A cash box (CajasEdit) comes with no code of its own: it takes the next number of its bank.
+            If String.IsNullOrEmpty(BE.Cuenta_Banco) Then BE.Cuenta_Banco = CStr(l.Escalar("SELECT RIGHT('0000' || CAST(COALESCE(MAX(CAST(cuenta_banco AS int)), 0) + 1 AS varchar(10)), 4) " &
+                "FROM cuenta_banco WHERE codigo_banco = @b AND cuenta_banco ~ '^[0-9]+$'", "@b", BE.Codigo_Banco))
             l.Ejecutar("INSERT INTO cuenta_banco (codigo_banco, cuenta_banco, " & Campos & ", idempresa, codigo_estado, idauditoria) VALUES (@Codigo_Banco, @Cuenta_Banco, @" &
                        Campos.Replace(", ", ", @") & ", @e, COALESCE(@Codigo_Estado, '01'), @IdAuditoria)", Datos.DeBE(BE, "@e", Datos.IdEmpresa()))
             GrabarDetalles(l, BE)

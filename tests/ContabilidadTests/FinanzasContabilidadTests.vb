@@ -57,4 +57,16 @@ Public Class FinanzasContabilidadTests
         Assert.Equal(cuentas.Rows(0)("cuenta_banco"), cuentas.Select("indice='" & 1 & "'")(0)("cuenta_banco"))
     End Sub
 
+    <Fact>
+    Public Sub Caja_chica_nueva_toma_el_siguiente_codigo_de_su_banco()
+        Dim Caja = Function(n As String) New Cuenta_Banco_BE With {.Cuenta_Banco = "", .Codigo_Banco = "000", .Descripcion = n, .Codigo_Moneda = "01", .Codigo_Estado = "01",
+            .Flag_Recibo = "S", .Flag_Chequera = "N", .Flag_Pos = "S", .Flag_Caja_Chica = "S", .Nombre_PC_Caja = "", .Flag_Cheque_Gerencia = "N", .Flag_Pago_Masivo = "N",
+            .Flag_ticket = "N", .Idsucursal = 1, .Numero_serie = 9, .Numero_actual = 1}
+        Dim a = Caja("CAJA TEST A"), b = Caja("CAJA TEST B")
+        Assert.True(Cuenta_Banco_BL.Nuevo(a))
+        Assert.True(Cuenta_Banco_BL.Nuevo(b))
+        Assert.Equal(CInt(a.Cuenta_Banco) + 1, CInt(b.Cuenta_Banco))
+        Assert.Equal("CAJA TEST B", Cuenta_Banco_BL.Lista_CB("a.codigo_banco='000' AND a.cuenta_banco='" & b.Cuenta_Banco & "'").Rows(0)("descripcion"))
+    End Sub
+
 End Class
