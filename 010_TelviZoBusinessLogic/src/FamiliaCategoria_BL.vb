@@ -96,20 +96,34 @@ Public Class FamiliaCategoria_BL
         Return Datos.Ejecutar("DELETE FROM familia_categoria WHERE idcategoria = @id", "@id", CInt(Val(If(IdCategoria, 0)))) > 0
     End Function
 
-    ''' <summary>The family tree: categories (nivel 1), lines (2) and sub-lines (3), keyed by familia_codigo under familia_padre, with their accounts.</summary>
-    Public Shared Function ListarTodosNuevo(Optional ByVal Flag As Boolean = False) As DataTable
+    ''' <summary>The family tree: categories (nivel 1), lines (2) and sub-lines (3), with Grupos also their groups (4), keyed by familia_codigo under
+    ''' familia_padre, with their accounts. Each row also carries the sequences and the SUNAT segment and family of its node and of the nodes above
+    ''' it, from which the edit dialogs of Man_Familia propose the next sequence (their TBFamilia) and show the SUNAT codes.</summary>
+    Public Shared Function ListarTodosNuevo(Optional ByVal Flag As Boolean = False, Optional ByVal Grupos As Boolean = False) As DataTable
         Const Cuentas As String = "cuenta_venta, cuenta_compra, cuenta_activo, cuenta_gasto, cuenta_costo, idplancontable AS plan_contable, idauditoria, abreviado"
+        Const Segmento As String = ", COALESCE(c.idsegmento_sunat, 0) AS idsegmento_sunat, COALESCE(sg.segmento_sunat, '') AS segmento_sunat"
+        Const Familia As String = ", COALESCE(l.idfamilia_sunat, 0), COALESCE(fs.familia_sunat, '')"
+        Const Sunat As String = " LEFT JOIN familia_segmento_sunat sg ON sg.idsegmento_sunat = c.idsegmento_sunat LEFT JOIN familia_familia_sunat fs ON fs.idfamilia_sunat = l.idfamilia_sunat"
         Return Datos.Tabla("SELECT * FROM (" &
             "SELECT 1 AS nivel, CAST(c.idcategoria AS varchar(30)) AS familia_codigo, '' AS familia_padre, c.categoria AS familia_descripcion, 'CATEGORIA' AS niveles, " &
             "c.idcategoria, 0 AS idlinea, 0 AS idsublinea, c.idcategoria AS codigo_categoria, 0 AS codigo_linea, 0 AS codigo_sublinea, c.categoria, '' AS linea, '' AS sublinea, " &
-            Cuentas.Replace("cuenta", "c.cuenta").Replace("idplan", "c.idplan").Replace("idaud", "c.idaud").Replace("abreviado", "c.abreviado") & " FROM familia_categoria c " &
+            Cuentas.Replace("cuenta", "c.cuenta").Replace("idplan", "c.idplan").Replace("idaud", "c.idaud").Replace("abreviado", "c.abreviado") &
+            ", c.secuencia_categoria, CAST(NULL AS int) AS secuencia_linea, CAST(NULL AS int) AS secuencia_sublinea, CAST(NULL AS int) AS secuencia_grupo, 0 AS idgrupo" & Segmento & ", 0 AS idfamilia_sunat, '' AS familia_sunat " &
+            "FROM familia_categoria c LEFT JOIN familia_segmento_sunat sg ON sg.idsegmento_sunat = c.idsegmento_sunat " &
             "UNION ALL SELECT 2, c.idcategoria || '.' || l.idlinea, CAST(c.idcategoria AS varchar(30)), l.linea, 'LINEA', c.idcategoria, l.idlinea, 0, c.idcategoria, l.idlinea, 0, " &
             "c.categoria, l.linea, '', " & Cuentas.Replace("cuenta", "l.cuenta").Replace("idplan", "l.idplan").Replace("idaud", "l.idaud").Replace("abreviado", "l.abreviado") &
-            " FROM familia_linea l JOIN familia_categoria c ON c.idcategoria = l.idcategoria " &
-            "UNION ALL SELECT 3, c.idcategoria || '.' || l.idlinea || '.' || s.idsublinea, c.idcategoria || '.' || l.idlinea, s.sublinea, 'SUBLINEA', c.idcategoria, l.idlinea, s.idsublinea, " &
+            ", c.secuencia_categoria, l.secuencia_linea, NULL, NULL, 0" & Segmento & Familia &
+            " FROM familia_linea l JOIN familia_categoria c ON c.idcategoria = l.idcategoria" & Sunat &
+            " UNION ALL SELECT 3, c.idcategoria || '.' || l.idlinea || '.' || s.idsublinea, c.idcategoria || '.' || l.idlinea, s.sublinea, 'SUBLINEA', c.idcategoria, l.idlinea, s.idsublinea, " &
             "c.idcategoria, l.idlinea, s.idsublinea, c.categoria, l.linea, s.sublinea, " & Cuentas.Replace("cuenta", "s.cuenta").Replace("idplan", "s.idplan").Replace("idaud", "s.idaud").Replace("abreviado", "s.abreviado") &
-            " FROM familia_sublinea s JOIN familia_linea l ON l.idcategoria = s.idcategoria AND l.idlinea = s.idlinea JOIN familia_categoria c ON c.idcategoria = s.idcategoria" &
-            ") f ORDER BY f.idcategoria, f.idlinea, f.idsublinea")
+            ", c.secuencia_categoria, l.secuencia_linea, s.secuencia_sublinea, NULL, 0" & Segmento & Familia &
+            " FROM familia_sublinea s JOIN familia_linea l ON l.idcategoria = s.idcategoria AND l.idlinea = s.idlinea JOIN familia_categoria c ON c.idcategoria = s.idcategoria" & Sunat &
+            If(Grupos, " UNION ALL SELECT 4, c.idcategoria || '.' || l.idlinea || '.' || s.idsublinea || '.' || g.idgrupo, c.idcategoria || '.' || l.idlinea || '.' || s.idsublinea, g.grupo, 'GRUPO', " &
+            "c.idcategoria, l.idlinea, s.idsublinea, c.idcategoria, l.idlinea, s.idsublinea, c.categoria, l.linea, s.sublinea, NULL, NULL, NULL, NULL, NULL, NULL, g.idauditoria, g.abreviado, " &
+            "c.secuencia_categoria, l.secuencia_linea, s.secuencia_sublinea, g.secuencia_grupo, g.idgrupo" & Segmento & Familia &
+            " FROM familia_grupo g JOIN familia_sublinea s ON s.idcategoria = g.idcategoria AND s.idlinea = g.idlinea AND s.idsublinea = g.idsublinea " &
+            "JOIN familia_linea l ON l.idcategoria = g.idcategoria AND l.idlinea = g.idlinea JOIN familia_categoria c ON c.idcategoria = g.idcategoria" & Sunat, "") &
+            ") f ORDER BY f.idcategoria, f.idlinea, f.idsublinea, f.nivel, f.idgrupo")
     End Function
 
 End Class
