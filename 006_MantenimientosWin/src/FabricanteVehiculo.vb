@@ -99,9 +99,6 @@ Public Class FabricanteVehiculo
         lblProgreso.Visible = True
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         hiloDatos.RunWorkerAsync()
-        ' ReportProgress works only because hiloDatos has WorkerReportsProgress set to True in the
-        ' designer. Otherwise this call throws.
-        hiloDatos.ReportProgress(1)
 
     End Sub
     Sub actualizar_inicio()
@@ -167,6 +164,10 @@ Public Class FabricanteVehiculo
 #End Region
 #Region "HILOS"
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles hiloDatos.DoWork
+        ' ReportProgress works only because hiloDatos has WorkerReportsProgress set to True in the
+        ' designer. Otherwise this call throws. It is called here, by the worker itself: called after
+        ' RunWorkerAsync it threw whenever the worker, whose work is short, had already completed.
+        hiloDatos.ReportProgress(1)
         actualizar_inicio()
     End Sub
     Private Sub hiloDatos_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles hiloDatos.ProgressChanged
