@@ -8,6 +8,7 @@ CREATE OR REPLACE VIEW mb_demo.busqueda_persona AS
     FROM mb_demo.persona p JOIN mb_demo.persona_tipo t ON t.idpersona = p.idpersona LEFT JOIN mb_demo.tipo_identidad ti ON ti.tipo_identidad = p.tipo_identidad WHERE p.codigo_estado = '01';
 
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
+    (34, 'idpersona', 'persona', 'Vendedores', 'SELECT * FROM busqueda_persona a WHERE a.tipo_persona = 3'),
     (49, 'idzona', 'zona', 'Zonas comerciales', 'SELECT a.idzona, a.zona FROM zona_comercial a WHERE a.codigo_estado = ''01'''),
     (50, 'idmodulo', 'modulo', 'Módulos', 'SELECT a.idmodulo, a.modulo, a.idzona, a.idarea FROM modulo_comercial a WHERE a.codigo_estado = ''01'''),
     (59, 'idlocal', 'local', 'Locales', 'SELECT a.idlocal, a.local, a.codigo, a.abreviado, a.idalmacen, a.idempresa, a.idsucursal FROM reposicion_local a WHERE a.codigo_estado = ''01'''),
