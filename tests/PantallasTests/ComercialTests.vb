@@ -100,6 +100,47 @@ Public Class ComercialTests
     End Sub
 
     <Fact>
+    Public Sub PedidoAbiertoCalculaElStockDisponibleDeSusLineas()
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 3, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IDPEDIDO_TIPO = 1, .IMPORTE_TOTAL = 118,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118}})}
+        Assert.True(New Pedidos_BL().nuevo(BE))
+        Try
+            Using pantalla As New PedidosEdit
+                Dim lineas = New Pedidos_BL().traerDetallePorId(BE.IDPEDIDO)
+                pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, lineas)
+                pantalla.recalcular_stock(0)
+                ' The last warehouse row of the product's stock, plus the line's own 2 units.
+                Dim stock = New Kardex_BL().StockActual("", 0).Select("codigo_producto = '1000100001'").Last()("cantidad")
+                Assert.Equal(CDec(stock) + 2D, CDec(lineas.Rows(0)("StockDisponible")))
+                Assert.Equal(lineas.Rows(0)("unidad_medida"), lineas.Rows(0)("codigo_unimed"))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PedidoTomaUbigeoYAgenciaDelLocalDelCliente()
+        Dim BE As New Persona_BE With {.Persona = "CLIENTE HC LOCAL", .Tipo_Identidad = "00", .Numero_Identidad = CStr(Now.Ticks Mod 100000000), .Flag_PNatural = "N",
+            .Codigo_Estado = "01", .Locales = New List(Of Persona_BE.LocalesBE)({New Persona_BE.LocalesBE With {.SECUENCIA = "1", .AGENCIA = "AGENCIA",
+            .DIRECCION = "AV. LOCAL 1", .DEPARTAMENTO = "LIMA", .PROVINCIA = "LIMA", .DISTRITO = "LIMA", .ZONA = "LIMA SUR", .IDAGENCIA = "1", .IDZONA = "2", .UBIGEO = "150101"}})}
+        Dim id = Persona_BL.Nuevo(BE, 1)
+        Try
+            Using pantalla As New PedidosEdit
+                pantalla.BuscarValores(New Pedidos_BL().TraerLocales(id).Rows(0)("SECUENCIA"))
+                Assert.Equal("150101", Campo(pantalla, "Ubigeo"))
+                Assert.Equal("1", CStr(Campo(pantalla, "Agencia")))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM persona_local WHERE idpersona = @p", "@p", id)
+            Ejecutar("DELETE FROM persona_tipo WHERE idpersona = @p", "@p", id)
+            Ejecutar("DELETE FROM persona_contacto WHERE idpersona = @p", "@p", id)
+            Ejecutar("DELETE FROM persona WHERE idpersona = @p", "@p", id)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AnalisisMayoristaFiltraPorLaZonaDelVendedor()
         Dim id = Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today,
             .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 118,
@@ -124,12 +165,16 @@ Public Class ComercialTests
     End Sub
 
     <Fact>
-    Public Sub GuiasPedidosProponeElNumeroSiguienteDeLaSerie()
+    Public Sub GuiasPedidosProponeElNumeroSiguienteDeLaSerieYConfiguraElMovimiento()
         Using pantalla As New GuiasPedidos
             pantalla.Show()
             Dim serie = Ctl(pantalla, "cboSeries").EditValue
             Assert.IsType(Of Integer)(serie)
             Assert.Equal(Kardex_BL.maximoNroDocumento("005", serie, 1) + 1, CInt(Ctl(pantalla, "txtNumero_documento").EditValue))
+            ' The sale movement (2) asks for neither branch nor establishment.
+            Ctl(pantalla, "busMovimiento").Codigo = "2"
+            pantalla.configuraMovimiento()
+            Assert.False(Ctl(pantalla, "cboSucursal").Enabled)
         End Using
     End Sub
 
