@@ -219,14 +219,14 @@ Partial Public Class VentaRapidaRetail
                 BE.Total_InAfecto = Format(T_Inafecto, "n")
             End If
 
-            ' Field(Of Integer) requires flag_icbper to hold a non-null integer in every row.
-            Dim importe_icbper As Decimal = Tabla.AsEnumerable().Where(Function(r) r.Field(Of Integer)("flag_icbper").ToString() = "1").Sum(Function(r) r.Field(Of Decimal)("importe_icbper"))
+            ' The bag-tax lines are those flagged "S" in flag_icbper, as the rest of the sale reads the flag.
+            Dim importe_icbper As Decimal = Tabla.AsEnumerable().Where(Function(r) r("flag_icbper").ToString() = "S").Sum(Function(r) r.Field(Of Decimal)("importe_icbper"))
             BE.IMPORTE_ICBPER = importe_icbper
 
             ' This replaces the non-taxable amounts set above in both branches, including the
             ' zeros of the separated-money case. Each flagged line counts unit price × quantity,
             ' e.g. 2 × 3.50 = 7.00.
-            Dim importe_inafecto As Decimal = Tabla.AsEnumerable().Where(Function(r) r.Field(Of Integer)("flag_inafecto").ToString() = "1").Sum(Function(r) r.Field(Of Decimal)("importe_unitario") * r.Field(Of Decimal)("cantidad"))
+            Dim importe_inafecto As Decimal = Tabla.AsEnumerable().Where(Function(r) r("flag_inafecto").ToString() = "S").Sum(Function(r) r.Field(Of Decimal)("importe_unitario") * r.Field(Of Decimal)("cantidad"))
             BE.Importe_InAfecto = importe_inafecto
             BE.Total_InAfecto = importe_inafecto
 

@@ -19,7 +19,7 @@ Public Class DocumentoVenta_BL
         "p.codigo_categoria AS idcategoria, p.codigo_linea AS idlinea, d.cantidad, d.cantidad_devuelta, d.cantidad_regalo, d.precio_unitario, d.precio_unitario_real, " &
         "d.porcentaje_descuento AS porc_descuento, d.porc_descuento_real, d.porcentaje_descuento1 AS porc_descuento1, d.porcentaje_descuento2 AS porc_descuento2, " &
         "d.importe_descuento1 AS descuento1, d.importe_descuento2 AS descuento2, d.importe_descuento, d.idmotor, d.idmotor2, d.importe_subtotal, d.importe_impuesto, " &
-        "d.importe_total, d.importe_icbper, d.costo_unitario, d.costo_unitario AS costo_movimiento, d.codigo_vendedor, d.glosa_descuento, COALESCE(d.flag_inafecto, 'N') AS flag_inafecto, COALESCE(d.flag_icbper, 'N') AS flag_icbper, " &
+        "d.importe_total, COALESCE(d.importe_icbper, 0) AS importe_icbper, d.precio_unitario AS importe_unitario, 0 AS flag_solo_igv, d.costo_unitario, d.costo_unitario AS costo_movimiento, d.codigo_vendedor, d.glosa_descuento, COALESCE(d.flag_inafecto, 'N') AS flag_inafecto, COALESCE(d.flag_icbper, 'N') AS flag_icbper, " &
         "d.flag_consignacion, d.flag_dscto_preferencial, d.idliquidacion, COALESCE(d.codigo_unimed_sunat, 'NIU') AS codigo_unimed_sunat, d.codigogs1 AS codigoGS1, " &
         "p.codigo_padre, COALESCE(p.codigo_amarre, '') AS codigo_amarre, p.flag_no_kardex, p.flag_donacion, p.codigotemporada AS TemporadaIdItem, 0 AS TipoCompraIdItem, d.precio_unitario_real AS Precio, " &
         "CAST(0 AS numeric(18,4)) AS Oferta, d.porcentaje_descuento AS Dscto, d.porcentaje_descuento, d.porcentaje_descuento AS porc_descuento_back, CAST('N' AS varchar(1)) AS flag_dscto, " &
@@ -245,10 +245,12 @@ Public Class DocumentoVenta_BL
         Return Listar_Todos_Detalles(Codigo_Movimiento_Caja)
     End Function
 
-    ''' <summary>The sale grid empty, with its columns; secuencia is text, as the quick sale clears it ("") while it groups promotions.</summary>
+    ''' <summary>The sale grid empty, with its columns; secuencia is text, as the quick sale clears it ("") while it groups promotions; the lines it adds start with no bag tax and not tax-only.</summary>
     Public Shared Function Listar_Todos_Detalles_Vacio() As DataTable
         Dim dt = Listar_Todos_Detalles(-1)
         dt.Columns("secuencia").DataType = GetType(String)
+        dt.Columns("flag_solo_igv").DefaultValue = 0
+        dt.Columns("importe_icbper").DefaultValue = 0D
         Return dt
     End Function
 
