@@ -112,7 +112,7 @@ Public Class Compra_Orden_BL
 
     ''' <summary>Units per shop (branch) of each product of the order (pre-distribution).</summary>
     Public Shared Function Obtener_Dist_Tienda(ByVal IdOrden As Object) As DataTable
-        Return Datos.Tabla("SELECT t.idorden, t.codigo_producto, t.idsucursal, s.sucursal, s.abreviado, t.cantidad FROM compras_orden_dist_tienda t " &
+        Return Datos.Tabla("SELECT t.idorden, t.codigo_producto, t.codigo_producto AS sku, t.idsucursal, s.sucursal, s.abreviado, t.cantidad FROM compras_orden_dist_tienda t " &
                            "LEFT JOIN m_sucursales s ON s.idsucursal = t.idsucursal WHERE t.idorden = @id ORDER BY t.codigo_producto, t.idsucursal", "@id", FilasCompras.Id(IdOrden))
     End Function
 
