@@ -6,11 +6,14 @@ Public Class Planeamiento_BL
         "a.costo_unit_local_plan * a.unidades AS costoplanificado, a.costo_unit_local_neg * a.unidades AS costonegociado FROM plan_ba a LEFT JOIN canal c ON c.idcanal = a.idcanal " &
         "LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN persona p ON p.idpersona = a.idcliente LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE a.codigo_estado <> '05'"
 
-    ''' <summary>Plans of the brand (by its name; "" for all) that overlap the period, with their phases.</summary>
+    ''' <summary>Plans of the brand (by its name; "" for all) that overlap the period, one row each, with the phase open in it
+    ''' (idfase/fase: the highest phase in state 01; 1 before any).</summary>
     Public Function TraerPlan(ByVal Marca As String, ByVal FechaIni As Date, ByVal FechaFin As Date) As DataTable
         Return Datos.Tabla("SELECT a.idplan, a.titulo, a.tipo_plan, a.codigo_marca, m.marca, a.idtemporada, a.codigo_solicitante, a.fecha_inicio, a.fecha_fin, a.codigo_estado, e.estado, " &
-            "f.fase, f.codigo_estado AS estado_fase FROM plan a LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
-            "LEFT JOIN plan_fase f ON f.idplan = a.idplan WHERE (@m = '' OR m.marca = @m) AND a.fecha_inicio <= @fin AND a.fecha_fin >= @ini ORDER BY a.idplan, f.fase",
+            "COALESCE((SELECT MAX(f.fase) FROM plan_fase f WHERE f.idplan = a.idplan AND f.codigo_estado = '01'), 1) AS idfase, " &
+            "COALESCE((SELECT MAX(f.fase) FROM plan_fase f WHERE f.idplan = a.idplan AND f.codigo_estado = '01'), 1) AS fase FROM plan a " &
+            "LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
+            "WHERE (@m = '' OR m.marca = @m) AND a.fecha_inicio <= @fin AND a.fecha_fin >= @ini ORDER BY a.idplan",
             "@m", If(Marca, ""), "@ini", FechaIni, "@fin", FechaFin)
     End Function
 

@@ -34,14 +34,14 @@ Public Class PlaneamientoTests
         For Each r As DataRow In siguiente.Rows : r("fase") = 2 : Next
         Assert.True(BL.CrearBA(siguiente, plan, 0))
         BL.CambiarEstadoFase("01", plan.ToString(), "2", Nothing)
-        Assert.Equal({"07", "01"}, BL.TraerPlan("", Today, Today).Select("idplan = " & plan, "fase").Select(Function(r) CStr(r("estado_fase"))))
+        Assert.Equal(2, CInt(Assert.Single(BL.TraerPlan("", Today, Today).Select("idplan = " & plan))("idfase")))
         For Each r As DataRow In BL.TraerPlanBA(plan, 2, 0).Rows
             BL.Eliminar(plan.ToString(), r("idplan_ba").ToString())
         Next
         BL.CambiarEstadoFase("03", plan.ToString(), "2", Nothing)
         BL.CambiarEstadoFase("01", plan.ToString(), "1", Nothing)
         Assert.Empty(BL.TraerPlanBA(plan, 2, 0).Rows)
-        Assert.Equal({"01", "03"}, BL.TraerPlan("", Today, Today).Select("idplan = " & plan, "fase").Select(Function(r) CStr(r("estado_fase"))))
+        Assert.Equal(1, CInt(Assert.Single(BL.TraerPlan("", Today, Today).Select("idplan = " & plan))("idfase")))
     End Sub
 
 End Class
