@@ -242,8 +242,8 @@ Public Class Man_Familia_Grupo_Edit
                     Else
                         GrabarImagen(_Id_Registro)
                     End If
-                    ' The key here has three parts, "category.line.group", for example "3.7.15".
-                    Padre.Id_Registro = _Codigo_Categoria + "." + _Codigo_Linea + "." + _Id_Registro
+                    ' The key has four parts, as for a new group: "category.line.subline.group", for example "3.7.2.15".
+                    Padre.Id_Registro = _Codigo_Categoria & "." & _Codigo_Linea & "." & IdsubLinea & "." & _Id_Registro
                     Me.Tag = "1"
                     Salir()
                 Else
