@@ -10,6 +10,8 @@ bash stubs/RabbitMQ/start.sh
 bash stubs/WhatsApp/start.sh
 grep -o '/var/lib/telvizo/[^"]*' 006_MantenimientosWin/src/App.config | sort -u | xargs mkdir -p
 export MONO_IOMAP=all
+# The ticket printer that the code reaches through Shell("print /d:..."): the spool stand-in of stubs/Print.
+export PATH="$PWD/stubs/Print:$PATH"
 # The code writes and reads dates as dd/MM/yyyy, the regional setting of the machines it was made for (Peru).
 cd 006_MantenimientosWin/src/bin/Debug
 if [ -n "${DISPLAY:-}" ]; then exec env LANG=es_PE.UTF-8 mono MantenimientosWin.exe; fi
