@@ -12,7 +12,8 @@ bash stubs/RabbitMQ/start.sh || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/WhatsApp/start.sh >/dev/null || { echo "0 passed, 1 failed"; exit 1; }
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :91 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!
-  export DISPLAY=:91; trap 'kill $xvfb' EXIT; sleep 1
+  export DISPLAY=:91; trap 'kill $xvfb' EXIT
+  for _ in $(seq 50); do [ -S /tmp/.X11-unix/X91 ] && break; sleep 0.2; done
 fi
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 passed=0; failed=0; status=0
