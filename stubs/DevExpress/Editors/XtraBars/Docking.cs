@@ -1,9 +1,10 @@
 // Stand-in for DevExpress.XtraBars.Docking: DockManager puts its root panels on the form; a DockPanel is a Panel with
-// a caption docked on its side (an auto-hidden panel is simply shown docked); options are kept.
+// a caption docked on its side (an auto-hidden one slides out of its strip when pointed at); options are kept.
 using System;
 using System.Collections.ObjectModel;
 using System.ComponentModel;
 using System.Drawing;
+using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Utils;
 using DevExpress.LookAndFeel;
@@ -66,7 +67,7 @@ namespace DevExpress.XtraBars.Docking
             set
             {
                 dock = value;
-                base.Dock = value == DockingStyle.Left ? System.Windows.Forms.DockStyle.Left : value == DockingStyle.Right ? System.Windows.Forms.DockStyle.Right
+                base.Dock = Parent is AutoHideContainer ? System.Windows.Forms.DockStyle.Fill : value == DockingStyle.Left ? System.Windows.Forms.DockStyle.Left : value == DockingStyle.Right ? System.Windows.Forms.DockStyle.Right
                     : value == DockingStyle.Top ? System.Windows.Forms.DockStyle.Top : value == DockingStyle.Bottom ? System.Windows.Forms.DockStyle.Bottom
                     : value == DockingStyle.Fill ? System.Windows.Forms.DockStyle.Fill : System.Windows.Forms.DockStyle.None;
             }
@@ -75,7 +76,12 @@ namespace DevExpress.XtraBars.Docking
         public DockVisibility Visibility
         {
             get => visibility;
-            set { visibility = value; Visible = value != DockVisibility.Hidden; }
+            set
+            {
+                visibility = value;
+                if (Parent is AutoHideContainer c) { c.Visible = value != DockVisibility.Hidden; c.Slide(value == DockVisibility.Visible); }
+                else Visible = value != DockVisibility.Hidden;
+            }
         }
 
 
@@ -87,20 +93,61 @@ namespace DevExpress.XtraBars.Docking
         public ControlContainer() { Dock = System.Windows.Forms.DockStyle.Fill; }
     }
 
-    /// <summary>Holds auto-hidden panels; here they are shown docked, so it takes their size.</summary>
+    /// <summary>Holds auto-hidden panels: a strip of the designer's size that shows their captions; pointing at it slides
+    /// the panel out over the form's content at the panel's own size, and it slides back when the pointer and the focus
+    /// have left it. A panel made Visible stays out.</summary>
     public class AutoHideContainer : Panel
     {
+        readonly Timer timer = new Timer { Interval = 300 };
+        Size collapsed;
+        bool open;
+
+        public AutoHideContainer()
+        {
+            timer.Tick += (s, e) => { if (!ClientRectangle.Contains(PointToClient(Cursor.Position)) && !ContainsFocus) Slide(false); };
+        }
+
+        DockPanel Panel => Controls.OfType<DockPanel>().FirstOrDefault();
+
         protected override void OnControlAdded(ControlEventArgs e)
         {
             base.OnControlAdded(e);
-            if (e.Control is DockPanel p)
+            if (e.Control is DockPanel p) { p.Dock = p.Dock; p.Visible = open; }
+        }
+
+        protected override void OnMouseEnter(EventArgs e) { base.OnMouseEnter(e); Slide(true); }
+
+        internal void Slide(bool show)
+        {
+            var p = Panel;
+            if (p == null) return;
+            timer.Enabled = show && p.Visibility == DockVisibility.AutoHide;
+            if (show == open) return;
+            open = show;
+            if (show)
             {
-                p.Dock = DockingStyle.Fill;
+                collapsed = Size;
                 var s = p.OriginalSize.IsEmpty ? p.Size : p.OriginalSize;
                 if (Dock == System.Windows.Forms.DockStyle.Left || Dock == System.Windows.Forms.DockStyle.Right) Width = Math.Max(Width, s.Width);
                 else Height = Math.Max(Height, s.Height);
+                BringToFront();
             }
+            else Size = collapsed;
+            p.Visible = show;
         }
+
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            base.OnPaint(e);
+            if (Dock == System.Windows.Forms.DockStyle.Left || Dock == System.Windows.Forms.DockStyle.Right)
+            {
+                e.Graphics.TranslateTransform(Width - 3, 6);
+                e.Graphics.RotateTransform(90);
+            }
+            e.Graphics.DrawString(Panel?.Text, Font, SystemBrushes.ControlText, 0, 0);
+        }
+
+        protected override void Dispose(bool disposing) { if (disposing) timer.Dispose(); base.Dispose(disposing); }
     }
 
     public class DockPanelCollection : Collection<DockPanel>

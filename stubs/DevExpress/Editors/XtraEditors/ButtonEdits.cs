@@ -603,6 +603,7 @@ namespace DevExpress.XtraEditors
     public class PopupContainerEdit : PopupBaseEdit
     {
         ToolStripDropDown drop;
+        Control shown;
 
         protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemPopupContainerEdit();
         public new RepositoryItemPopupContainerEdit Properties => (RepositoryItemPopupContainerEdit)base.Properties;
@@ -626,6 +627,7 @@ namespace DevExpress.XtraEditors
         {
             var content = PopupContent;
             if (content == null || IsPopupOpen || !RaiseQueryPopUp() || IsPopupOpen) return; // a QueryPopUp handler may have shown it already
+            shown = content;
             content.Visible = true;
             content.Location = Point.Empty; // Mono's host keeps the control where its form had it (a blank band above it)
             drop = new ToolStripDropDown { AutoClose = Properties.CloseOnOuterMouseClick, Padding = Padding.Empty };
@@ -639,7 +641,7 @@ namespace DevExpress.XtraEditors
 
         void AfterClose()
         {
-            var content = PopupContent;
+            var content = shown; // not PopupContent again: a checked combo would reload its list before reading the checks
             if (drop != null) { var d = drop; drop = null; d.Items.Clear(); BeginInvoke((Action)d.Dispose); } // not inside its own Closed event
             if (content != null) content.Visible = false;
             OnPopupClosed();
@@ -683,8 +685,9 @@ namespace DevExpress.XtraEditors
 
         protected override void OnPopupClosed()
         {
-            for (int i = 0; i < list.Items.Count && i < Properties.Items.Count; i++)
-                Properties.Items[i].CheckState = list.GetItemChecked(i) ? CheckState.Checked : CheckState.Unchecked;
+            var items = Properties.Items.ToList(); // by position: Items[i] finds an item by its value
+            for (int i = 0; i < list.Items.Count && i < items.Count; i++)
+                items[i].CheckState = list.GetItemChecked(i) ? CheckState.Checked : CheckState.Unchecked;
             RefreshEditValue();
         }
 

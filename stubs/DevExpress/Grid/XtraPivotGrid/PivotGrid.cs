@@ -271,6 +271,10 @@ namespace DevExpress.XtraPivotGrid
         IList list;
         PropertyDescriptorCollection properties;
         readonly DataGridView table;
+        // the field headers by area; a click on one offers the areas to move it to, as dragging it does in the real control
+        readonly FlowLayoutPanel headers = new FlowLayoutPanel { Dock = DockStyle.Top, AutoSize = true, AutoSizeMode = AutoSizeMode.GrowAndShrink };
+        readonly ContextMenuStrip areaMenu = new ContextMenuStrip();
+        static readonly string[] AreaNames = { "Filas:", "Columnas:", "Filtro:", "Datos:" };
         // one summary row: its group key values and the source row positions it gathers
         List<KeyValuePair<object[], List<int>>> groups = new List<KeyValuePair<object[], List<int>>>();
         List<PivotGridField> groupFields = new List<PivotGridField>(), dataFields = new List<PivotGridField>();
@@ -309,6 +313,7 @@ namespace DevExpress.XtraPivotGrid
             table.DoubleClick += (s, e) => OnDoubleClick(e);
             table.Click += (s, e) => OnClick(e);
             Controls.Add(table);
+            Controls.Add(headers);
         }
 
         public PivotGridAppearances Appearance { get; } = new PivotGridAppearances();
@@ -426,6 +431,7 @@ namespace DevExpress.XtraPivotGrid
                 return 0;
             });
             ShowData();
+            ShowHeaders();
         }
 
         string ValueText(PivotGridField f, object v, PivotGridValueType type)
@@ -469,6 +475,35 @@ namespace DevExpress.XtraPivotGrid
             }
         }
 
+        void ShowHeaders()
+        {
+            headers.SuspendLayout();
+            while (headers.Controls.Count > 0) headers.Controls[0].Dispose();
+            foreach (var area in new[] { PivotArea.FilterArea, PivotArea.DataArea, PivotArea.ColumnArea, PivotArea.RowArea })
+            {
+                headers.Controls.Add(new Label { Text = AreaNames[(int)area], AutoSize = true, Margin = new Padding(6, 8, 0, 0) });
+                foreach (var f in Fields.Where(x => x.Visible && x.Area == area).OrderBy(x => x.AreaIndex))
+                {
+                    var b = new Button { Text = f.Title, AutoSize = true, AutoSizeMode = AutoSizeMode.GrowAndShrink };
+                    b.Click += (s, e) => ShowAreaMenu(b, f);
+                    headers.Controls.Add(b);
+                }
+            }
+            headers.ResumeLayout();
+        }
+
+        void ShowAreaMenu(Control header, PivotGridField f)
+        {
+            areaMenu.Items.Clear();
+            foreach (PivotArea area in Enum.GetValues(typeof(PivotArea)))
+            {
+                var item = new ToolStripMenuItem(AreaNames[(int)area].TrimEnd(':')) { Checked = f.Area == area };
+                item.Click += (s, e) => { f.AreaIndex = Fields.Count(x => x.Area == area && x != f); f.Area = area; BeginInvokeRefresh(); };
+                areaMenu.Items.Add(item);
+            }
+            areaMenu.Show(header, 0, header.Height);
+        }
+
         void ShowData()
         {
             GetShownData(out var header, out var rows, true);
@@ -496,7 +531,7 @@ namespace DevExpress.XtraPivotGrid
         public void BeginUpdate() => building++;
         public void EndUpdate() { if (building > 0) building--; RefreshData(); }
         public void BeginInit() { }
-        public void EndInit() { }
+        public void EndInit() => RefreshData();
         public void ShowPrintPreview() { }
 
         public void ExportToXls(string filePath) { GetShownData(out var h, out var r, false); DevExpress.XtraExport.GridExporter.Write(filePath, h, r, false); }
