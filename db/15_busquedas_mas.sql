@@ -20,7 +20,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (5061, 'codigo_usuario', 'nombre', 'Usuarios', 'SELECT a.codigo_usuario, a.nombre, a.cargo, a.email FROM usuario a WHERE a.codigo_estado = ''01'''),
     (5067, 'iditem', 'item', 'Items de características', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.caracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'''),
     (5068, 'idlocal', 'local', 'Locales', 'SELECT a.idlocal, a.local, a.codigo, a.abreviado, a.idalmacen, a.idempresa, a.idsucursal, a.codigo_marca, a.flag_corner, a.flag_cd, a.codigo_estado FROM reposicion_local a'),
-    (5070, 'idpersona', 'persona', 'Vendedores', 'SELECT * FROM busqueda_persona a WHERE a.tipo_persona = 3'),
+    (5070, 'codigo_vendedor', 'vendedor', 'Vendedores', 'SELECT a.codigo_vendedor, a.vendedor, a.abreviado, a.documento_identidad, a.idzona FROM vendedor a WHERE a.codigo_estado = ''01'''),
     (5071, 'idcaracteristica', 'caracteristica', 'Características', 'SELECT a.idcaracteristica, a.caracteristica, a.identificador FROM caracteristica a WHERE a.codigo_estado = ''01'''),
     (5072, 'idcaracteristica', 'caracteristica', 'Características', 'SELECT a.idcaracteristica, a.caracteristica, a.identificador FROM caracteristica a WHERE a.codigo_estado = ''01'''),
     (5073, 'iditem', 'item', 'Items de características', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.caracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'''),
