@@ -2,7 +2,7 @@
 ''' type is for) and their reasons (table documento_motivo).</summary>
 Public Class Documento_BL
 
-    Private Const Columnas As String = "codigo_documento, documento, abreviado, dh, codigo_tributario, comentario, codigo_estado, idauditoria, " &
+    Private Const Columnas As String = "codigo_documento, documento, abreviado, dh, codigo_tributario, COALESCE(comentario, '') AS comentario, codigo_estado, idauditoria, " &
         "flag_sistema, flag_serie, flag_credito, flag_almacen, flag_venta, flag_letra_cobrar, flag_letra, flag_notacredito, flag_notadebito, flag_dua, flag_rph, " &
         "flag_igv, autogenera, flag_coa, flag_os, flag_pos, flag_cotizacion, flag_percepcion, flag_honorarios, flag_compra, flag_gasto, flag_retencion, " &
         "flag_pagoadelantado, flag_letraxcobrar, flag_opago, flag_fact_electronica, flag_requerimiento, flag_oc"
