@@ -627,8 +627,10 @@ namespace DevExpress.XtraEditors
             var content = PopupContent;
             if (content == null || IsPopupOpen || !RaiseQueryPopUp() || IsPopupOpen) return; // a QueryPopUp handler may have shown it already
             content.Visible = true;
+            content.Location = Point.Empty; // Mono's host keeps the control where its form had it (a blank band above it)
             drop = new ToolStripDropDown { AutoClose = Properties.CloseOnOuterMouseClick, Padding = Padding.Empty };
             var host = new ToolStripControlHost(content) { AutoSize = false, Size = content.Size, Margin = Padding.Empty, Padding = Padding.Empty };
+            GC.SuppressFinalize(host); // the content outlives the host: a finalized host would dispose it (and Mono fails doing so)
             drop.Items.Add(host);
             drop.Closed += (s, e) => AfterClose();
             RaisePopup();
