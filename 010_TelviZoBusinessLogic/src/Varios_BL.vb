@@ -1,11 +1,11 @@
-''' <summary>Small lookups shared by many screens: currencies, months, kinds of party, rates, payment days,
+﻿''' <summary>Small lookups shared by many screens: currencies, months, kinds of party, rates, payment days,
 ''' named settings (sys_parametro_net), the e-mail queue (cola_correo) and a few analysis queries.</summary>
 Public Class Varios_BL
 
-    ''' <summary>Currencies for combos (codigo_moneda, moneda, abreviado); Excluir leaves one currency out; Filtro is given SQL.</summary>
-    Public Shared Function ListaCBMonedas(ByVal Excluir As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT codigo_moneda, moneda, abreviado, codigo_sunat FROM moneda WHERE codigo_estado = '01' AND codigo_moneda <> @x" & Datos.Filtro(Filtro) &
-                           " ORDER BY codigo_moneda", "@x", CStr(If(IsDBNull(Excluir), "", If(Excluir, ""))))
+    ''' <summary>Currencies for combos (codigo_moneda, moneda, abreviado); Filtro is given SQL. Moneda, the currency an exchange starts from
+    ''' (CambioDineroEdit), stays in the list: the screen takes the other one by its position (the second of soles and dollars).</summary>
+    Public Shared Function ListaCBMonedas(ByVal Moneda As Object, ByVal Filtro As String) As DataTable
+        Return Datos.Tabla("SELECT codigo_moneda, moneda, abreviado, codigo_sunat FROM moneda WHERE codigo_estado = '01'" & Datos.Filtro(Filtro) & " ORDER BY codigo_moneda")
     End Function
 
     Public Shared Function Lista_CB_Monedas(ByVal Filtro As String) As DataTable

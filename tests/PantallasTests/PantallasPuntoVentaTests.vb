@@ -146,4 +146,21 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>A currency exchange at the register (CambioDineroEdit new, as the closing and the menu open it): soles out, dollars in at the
+    ''' rate of the settings.</summary>
+    <Fact>
+    Public Sub Cambio_de_dinero_guarda_las_monedas_y_el_importe_cambiado()
+        Dim glosa = "CAMBIO " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using pantalla As New CambioDineroEdit
+            pantalla.Id_Registro = 0
+            pantalla.Show()
+            Application.DoEvents()
+            Ctl(pantalla, "txtGlosa").EditValue = glosa
+            Ctl(pantalla, "txtImporte").EditValue = 75D
+            Ctl(pantalla, "btnGrabar").PerformClick()
+        End Using
+        Assert.Equal("01-02", CStr(Ejecutar("SELECT moneda_origen || '-' || moneda_cambio FROM cambio_dinero_caja WHERE glosa = @g", "@g", glosa)))
+        Assert.Equal(20D, CDec(Ejecutar("SELECT importe_cambio FROM cambio_dinero_caja WHERE glosa = @g", "@g", glosa)))
+    End Sub
+
 End Class
