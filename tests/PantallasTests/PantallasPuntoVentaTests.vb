@@ -163,4 +163,27 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(20D, CDec(Ejecutar("SELECT importe_cambio FROM cambio_dinero_caja WHERE glosa = @g", "@g", glosa)))
     End Sub
 
+    ''' <summary>A new loan of assets (Comodato > Nuevo) is saved with its document, customer and seller picked in the header's finders.</summary>
+    <Fact>
+    Public Sub Comodato_nuevo_se_graba_con_su_cabecera()
+        Dim antes = CInt(Ejecutar("SELECT COALESCE(MAX(idcomodato), 0) FROM comodato"))
+        Using pantalla As New ComodatoEdit
+            pantalla.Show()
+            Ctl(pantalla, "busDocumento").Codigo = "033"
+            Ctl(pantalla, "cboClientes").Codigo = "15"
+            Ctl(pantalla, "cboVendedor").Codigo = "1"
+            Assert.Equal("20601234565", CStr(Ctl(pantalla, "txtRuc").EditValue))
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                           f.Aceptar(True)
+                                       Next
+                                   End Sub
+                t.Start()
+                Ctl(pantalla, "btnGuardar").PerformClick()
+            End Using
+        End Using
+        Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM comodato WHERE idcomodato > @a AND idpersona = 15 AND idvendedor = 1 AND codigo_documento = '033'", "@a", antes)))
+    End Sub
+
 End Class
