@@ -52,4 +52,13 @@ Public Class OrdenAlmacenTests
         Assert.Equal(0D, CDec(fila("cantidad_proforma")))
     End Sub
 
+    ''' <summary>The order's product picker lists what the supplier sells, at its price and in its purchase currency (the
+    ''' picker refuses a product whose currency differs from the order's).</summary>
+    <Fact>
+    Public Sub Productos_del_proveedor_con_su_precio_y_moneda()
+        Dim fila = Assert.Single(Producto_BL.Listar_Todos2("1000100001", eTipoBusqueda.Codigo, 0, 0, "", 2, 1, "N").Rows.Cast(Of DataRow))
+        Assert.Equal("01", fila("codigo_moneda"))
+        Assert.Equal(25D, CDec(fila("importe")))
+    End Sub
+
 End Class

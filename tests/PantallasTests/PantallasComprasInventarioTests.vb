@@ -10,7 +10,7 @@ Public Class PantallasComprasInventarioTests
         Entorno.Iniciar()
     End Sub
 
-    ''' <summary>A new order (Tran_Orden_Compra > Nuevo) holds the day's dollar rate that Validar_Cabecera asks for.</summary>
+    ''' <summary>A new order (Tran_Orden_Compra > Nuevo) holds the day's dollar rate that Validar_Cabecera asks for, and the period's withholding rate.</summary>
     <Fact>
     Public Sub OrdenNuevaTomaElTipoDeCambioDelDia()
         Using pantalla As New Tran_Orden_Compra_Edit
@@ -19,6 +19,8 @@ Public Class PantallasComprasInventarioTests
             Dim BE = CType(GetType(Tran_Orden_Compra_Edit).GetField("BE", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), Compra_Orden_BE)
             Assert.NotEqual(0D, BE.Tipo_Cambio)
             Assert.Equal(Tipo_Cambio_BL.Obtener_TC_Venta("02", Today), BE.Tipo_Cambio)
+            ' The withholding rate of the period, which the order saves as a number.
+            Assert.Equal(Parametro_BL.Obtener_Variable(Now.Year, Now.Month, "tasa_retencion_igv"), CDec(Ctl(pantalla, "txtPorcRetencion").EditValue))
         End Using
     End Sub
 
