@@ -391,7 +391,7 @@ Partial Class FacturarGuias
         Me.lblSerie.Text = "Serie :"
         Me.rgDocumentoAlmacen.Location = New System.Drawing.Point(795, 130)
         Me.rgDocumentoAlmacen.Name = "rgDocumentoAlmacen"
-        Me.rgDocumentoAlmacen.Size = New System.Drawing.Size(190, 22)
+        Me.rgDocumentoAlmacen.Size = New System.Drawing.Size(290, 22)
         Me.LabelControl9.Location = New System.Drawing.Point(700, 130)
         Me.LabelControl9.Name = "LabelControl9"
         Me.LabelControl9.Size = New System.Drawing.Size(90, 20)
@@ -573,6 +573,10 @@ Partial Class FacturarGuias
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         ' Key and text columns of the lookups, as the sibling screens' designers give them.
+        Me.busCliente.CargarTodo = True
+        Me.busCliente2.CargarTodo = True
+        Me.busDocumento.CargarTodo = True
+        Me.cboVendedor.CargarTodo = True
         Me.busCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Entidad_SegunAcceso
         Me.busCliente2.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Entidad_SegunAcceso
         Me.busDocumento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.DOCUMENTO_EMISION
