@@ -156,6 +156,7 @@ Public Class Kardex_BL
             If BE_Req IsNot Nothing AndAlso BE_Req.IdRequerimiento > 0 Then Requerimiento_Kardex_BL.Atender(l, BE_Req.IdRequerimiento, BE)
             For Each o In If(BE.Detalles, New List(Of Kardex_BE.DetalleBE)).Where(Function(d) d.IdOrden > 0).Select(Function(d) d.IdOrden).Distinct()
                 l.Ejecutar(AtencionOC, "@o", o)
+                l.Ejecutar(OrdenAtendida, "@o", o)
             Next
             If BEVou IsNot Nothing Then l.Ejecutar("UPDATE kardex SET flag_voucher = 'S' WHERE idkardex = @k", "@k", BE.IdKardex)
             l.Confirmar()
@@ -358,8 +359,14 @@ Public Class Kardex_BL
 
     ''' <summary>Marks the lines of the purchase order's entries as served: each order line's cantidad_atendida is the quantity received.</summary>
     Public Shared Function actualizaAtencionOC(ByVal IdOrden As Object) As Boolean
-        Return Datos.Ejecutar(AtencionOC, "@o", Id(IdOrden)) >= 0
+        Dim r = Datos.Ejecutar(AtencionOC, "@o", Id(IdOrden)) >= 0
+        Datos.Ejecutar(OrdenAtendida, "@o", Id(IdOrden))
+        Return r
     End Function
+
+    ''' <summary>An order whose every line is received is attended (10), as the history of Entrada desde OC lists it.</summary>
+    Private Const OrdenAtendida As String = "UPDATE compras_orden_cabecera SET codigo_estado = '10' WHERE idorden = @o AND codigo_estado NOT IN ('05', '10') " &
+        "AND NOT EXISTS (SELECT 1 FROM compras_orden_detalle x WHERE x.idorden = @o AND x.cantidad_atendida < x.cantidad)"
 
     Private Const AtencionOC As String = "UPDATE compras_orden_detalle SET cantidad_atendida = COALESCE((SELECT SUM(d.cantidad) " & Movs & " AND k.tipo_movimiento = 'E' " &
             "AND d.idorden = compras_orden_detalle.idorden AND d.codigo_producto = compras_orden_detalle.codigo_producto), 0) WHERE idorden = @o"

@@ -42,6 +42,7 @@ Public Class OrdenAlmacenTests
         Assert.Equal(10D, Kardex_BL.buscarStock(p1, 1))
         Assert.Equal(5D, Kardex_BL.buscarStock(p2, 1))
         Assert.Empty(Compra_Orden_BL.Listar_Todos_Cabecera(DateTime.MinValue, DateTime.MinValue, pendientes).Select("idorden=" & id))
+        Assert.Equal("10", Compra_Orden_BL.Obtener_Cabecera(id).Codigo_Estado)
     End Sub
 
     <Fact>
