@@ -42,6 +42,7 @@ Public Class OrdenAlmacenTests
         Assert.Equal(10D, Kardex_BL.buscarStock(p1, 1))
         Assert.Equal(5D, Kardex_BL.buscarStock(p2, 1))
         Assert.Empty(Compra_Orden_BL.Listar_Todos_Cabecera(DateTime.MinValue, DateTime.MinValue, pendientes).Select("idorden=" & id))
+        Assert.Equal("10", Compra_Orden_BL.Obtener_Cabecera(id).Codigo_Estado)
     End Sub
 
     <Fact>
@@ -50,6 +51,15 @@ Public Class OrdenAlmacenTests
         Dim fila = Compra_Solicitud_BL.Listar_Todos_Cabecera(Today, Today, "").Select("idsolicitud=" & id)(0)
         Assert.Equal(10D, CDec(fila("cantidad_solicitada")))
         Assert.Equal(0D, CDec(fila("cantidad_proforma")))
+    End Sub
+
+    ''' <summary>The order's product picker lists what the supplier sells, at its price and in its purchase currency (the
+    ''' picker refuses a product whose currency differs from the order's).</summary>
+    <Fact>
+    Public Sub Productos_del_proveedor_con_su_precio_y_moneda()
+        Dim fila = Assert.Single(Producto_BL.Listar_Todos2("1000100001", eTipoBusqueda.Codigo, 0, 0, "", 2, 1, "N").Rows.Cast(Of DataRow))
+        Assert.Equal("01", fila("codigo_moneda"))
+        Assert.Equal(25D, CDec(fila("importe")))
     End Sub
 
 End Class
