@@ -37,8 +37,8 @@ Partial Public Class Tran_Compensacion_No_Registrado
         _BE.IdPersona = Val(busAuxiliar.Codigo)
         _BE.Persona = busAuxiliar.Descripcion
         _BE.Analitico_Contable = txtAnalitico.EditValue
-        _BE.Centro_Costo = busCentroCostos.Codigo
-        _BE.Codigo_Documento = busDocumento.Codigo
+        _BE.Centro_Costo = busCentroCostos.Codigo & ""
+        _BE.Codigo_Documento = busDocumento.Codigo & ""
         _BE.Documento = txtDocumento.EditValue
         _BE.Doc = busDocumento.Descripcion
         _BE.Importe = Math.Abs(CDec(txtImporte.EditValue))

@@ -82,6 +82,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
 
                     row("dtc") = 0.0
                     row("idanexo") = frm.BE.IdAnexo
+                    row("total_soles") = row("importe_soles") : row("total_dolares") = row("importe_dolares") : row("analitico") = frm.BE.Analitico_Contable
                     row("anexo") = frm.BE.Anexo
                 Next
             End If
@@ -142,6 +143,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                 row("dtc") = 0.0
                 row("idanexo") = frm.BE.IdAnexo
                 row("anexo") = frm.BE.Anexo
+                row("total_soles") = row("importe_soles") : row("total_dolares") = row("importe_dolares") : row("analitico") = frm.BE.Analitico_Contable
 
                 row("idtransaccion") = 0
 

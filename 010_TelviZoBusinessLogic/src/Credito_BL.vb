@@ -14,6 +14,7 @@ Public Class Credito_BL
                 "codigo_estado, idauditoria) SELECT @Fecha, @Importe, @Tipo_Cambio, @Glosa, @Codigo_Moneda, @IdPersona, @Tipo_Persona, @IdVoucher, @IdProyecto, " &
                 "COALESCE(MAX(numero_documento), 0) + 1, COALESCE(@Codigo_Estado, '01'), @IdAuditoria FROM credito", Datos.DeBE(BECred))
             Detalles(l, BECred)
+            Asiento(l, BECred, BE_Vou)
             l.Confirmar()
         End Using
         Documentos(BECred, BE_Doc, BE_Doc_Mov)
@@ -29,6 +30,7 @@ Public Class Credito_BL
             If n = 0 Then Return False
             l.Ejecutar("DELETE FROM credito_detalle WHERE idcredito = @id", "@id", BECred.IdCredito)
             Detalles(l, BECred)
+            Asiento(l, BECred, BE_Vou)
             If BE_Doc_Mov IsNot Nothing Then l.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idfinanciamiento = @id", "@id", BECred.IdCredito)
             l.Confirmar()
         End Using
@@ -44,6 +46,16 @@ Public Class Credito_BL
                 "tipo_cambio, idpersona, tipo_persona) VALUES (@id, @s, @Cuenta, @Codigo_Moneda, @Importe, @Importe_Soles, @Importe_Dolares, @Codigo_Documento, @Documento, @Fecha_Emision, " &
                 "@DH, @Glosa, @Tipo_Cambio, @IdPersona, @Tipo_Persona)", Datos.DeBE(d, "@id", BECred.IdCredito, "@s", s))
         Next
+    End Sub
+
+    ''' <summary>Records (or rewrites) the voucher of the credit (Asiento_BL.Asiento_Documento_Letra_x_Cobrar) and keeps its id on the credit.</summary>
+    Private Shared Sub Asiento(ByVal l As Datos.Lote, ByVal BECred As Credito_BE, ByVal BE_Vou As Voucher_BE)
+        If BE_Vou Is Nothing Then Return
+        If BE_Vou.IdVoucher = 0 Then BE_Vou.IdVoucher = CInt(Val(If(l.Escalar("SELECT idvoucher FROM credito WHERE idcredito = @id", "@id", BECred.IdCredito), 0)))
+        Dim idv = Voucher_BL.Grabar(l, BE_Vou)
+        If idv = 0 Then Return
+        BECred.IdVoucher = idv
+        l.Ejecutar("UPDATE credito SET idvoucher = @v WHERE idcredito = @id", "@v", idv, "@id", BECred.IdCredito)
     End Sub
 
     ''' <summary>Issues (or updates) the letters and records the cancellation of the invoices by the credit.</summary>
@@ -74,15 +86,42 @@ Public Class Credito_BL
         Return CInt(Val(If(Datos.Escalar("SELECT numero_documento FROM credito WHERE idcredito = @id", "@id", CInt(Val(If(IdCredito, 0)))), 0)))
     End Function
 
+    ''' <summary>The lines of the credit as its screen (Tran_Documento_Letra_X_Cobrar_Edit) shows and adds them: the invoices it
+    ''' cancels (no_registrado 'N', idtransaccion, from the collections with idfinanciamiento = the credit) and the ledger lines
+    ''' typed in (no_registrado 'S', credito_detalle); 0 gives the empty table.</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal IdCredito As Object) As DataTable
-        Return Datos.Tabla("SELECT d.*, d.codigo_documento || '-' || COALESCE(d.documento, '') AS doc, p.persona FROM credito_detalle d LEFT JOIN persona p ON p.idpersona = d.idpersona " &
-                           "WHERE d.idcredito = @id ORDER BY d.secuencia", "@id", CInt(Val(If(IdCredito, 0))))
+        Const Resto As String = "CAST(0 AS numeric(18,4)) AS dtc, CAST('' AS varchar(20)) AS analitico, CAST('' AS varchar(20)) AS centro_costo, CAST('' AS varchar(20)) AS partida, " &
+            "0 AS codigo_concepto, CAST(NULL AS timestamp) AS fecha_vence, 0 AS idproyecto, CAST('' AS varchar(150)) AS proyecto, 0 AS idanexo, CAST('' AS varchar(150)) AS anexo, " &
+            "CAST('N' AS varchar(1)) AS flag_arendir_adelanto, 0 AS area_trabajo, CAST('' AS varchar(150)) AS area_trabajo_nombre, " &
+            "0 AS area_trabajo_gasto_aprobacion, CAST('' AS varchar(150)) AS area_trabajo_gasto_aprobacion_nombre, CAST('' AS varchar(50)) AS codigo_usuario_gasto_aprobacion, " &
+            "CAST('' AS varchar(20)) AS analitico_contable, CAST('N' AS varchar(1)) AS adelanto, 0 AS cheque, 0 AS cheque_item, CAST('' AS varchar(3)) AS codigo_banco, " &
+            "CAST('' AS varchar(30)) AS cuenta_banco, 0 AS idauditoria_cheque_recibo"
+        Dim t = Datos.Tabla("SELECT m.movimiento AS secuencia, CAST('N' AS varchar(1)) AS no_registrado, 0 AS idprovision, m.idtransaccion, CAST('DOCUMENTO' AS varchar(20)) AS tipo, " &
+            "h.documento AS codigo, CAST(d.documento AS varchar(150)) AS descripcion, d.abreviado || ' ' || h.documento AS doc, h.codigo_documento, h.documento, CAST('' AS varchar(20)) AS cuenta, " &
+            "h.idpersona, 1 AS tipo_persona, p.persona, m.glosa, m.tipo_cambio, m.tipo_cambio AS tipo_cambio_original, CAST('H' AS varchar(1)) AS dh, m.codigo_moneda, m.importe, " &
+            "m.importe_mn AS total_soles, m.importe_me AS total_dolares, m.importe_mn AS importe_soles, m.importe_me AS importe_dolares, m.movimiento AS item, h.fecha_documento AS fecha_emision, COALESCE(h.flag_notacredito, 'N') AS flag_notacredito, " & Resto & " FROM movimiento_documento m " &
+            "JOIN cabecera_documento h ON h.idtransaccion = m.idtransaccion LEFT JOIN documento d ON d.codigo_documento = h.codigo_documento LEFT JOIN persona p ON p.idpersona = h.idpersona " &
+            "WHERE m.idfinanciamiento = @id AND m.codigo_estado <> '05' AND @id > 0 UNION ALL " &
+            "SELECT 1000 + d.secuencia, 'S', 0, 0, 'CUENTA', d.cuenta, pc.descripcion, COALESCE(d.codigo_documento, '') || ' ' || COALESCE(d.documento, ''), d.codigo_documento, d.documento, " &
+            "d.cuenta, d.idpersona, d.tipo_persona, p.persona, d.glosa, d.tipo_cambio, d.tipo_cambio, d.dh, d.codigo_moneda, d.importe, d.importe_soles, d.importe_dolares, d.importe_soles, " &
+            "d.importe_dolares, d.secuencia, d.fecha_emision, 'N', " & Resto &
+            " FROM credito_detalle d JOIN credito c ON c.idcredito = d.idcredito LEFT JOIN plan_contable pc ON pc.cuenta = d.cuenta AND pc.anio = EXTRACT(YEAR FROM c.fecha) " &
+            "LEFT JOIN persona p ON p.idpersona = d.idpersona WHERE d.idcredito = @id ORDER BY 1", "@id", CInt(Val(If(IdCredito, 0))))
+        ' The lines the screen adds start blank (text) or zero (numbers) where it sets nothing.
+        For Each c As DataColumn In t.Columns
+            c.DefaultValue = If(c.DataType Is GetType(String), CObj(""), If(c.DataType Is GetType(Date), CObj(DBNull.Value), Convert.ChangeType(0, c.DataType)))
+        Next
+        Return t
     End Function
 
-    ''' <summary>The letters of the credit with their balance.</summary>
+    ''' <summary>The letters of the credit as its screen numbers them (cuota, documento, fecha_vence, importe, dias, dia_nombre)
+    ''' with their balance; 0 gives the empty table the screen fills.</summary>
     Public Shared Function Listar_Todos_Cuotas(ByVal IdCredito As Object) As DataTable
-        Return Datos.Tabla(Documento_Transaccion_BL.Cartera & " AND a.idtransaccion IN (SELECT idtransaccion FROM credito_documento WHERE idcredito = @id)) a ORDER BY a.fecha_vencimiento",
-                           "@id", CInt(Val(If(IdCredito, 0))))
+        Return Datos.Tabla("SELECT CAST(ROW_NUMBER() OVER (ORDER BY a.fecha_vencimiento, a.idtransaccion) AS int) AS cuota, CAST(a.numero_documento AS varchar(20)) AS documento, " &
+            "a.fecha_vencimiento AS fecha_vence, a.importe_total AS importe, CAST(CAST(a.fecha_vencimiento AS date) - CAST(a.fecha_documento AS date) AS int) AS dias, " &
+            "CAST('' AS varchar(20)) AS dia_nombre, a.* FROM (" & Documento_Transaccion_BL.Cartera &
+            " AND a.idtransaccion IN (SELECT idtransaccion FROM credito_documento WHERE idcredito = @id)) a) a ORDER BY a.fecha_vencimiento, a.idtransaccion",
+            "@id", CInt(Val(If(IdCredito, 0))))
     End Function
 
     ''' <summary>Credits of the period; Filtro is given SQL over a (credito) and b (persona).</summary>

@@ -69,4 +69,27 @@ Public Class FinanzasContabilidadTests
         Assert.Equal("CAJA TEST B", Cuenta_Banco_BL.Lista_CB("a.codigo_banco='000' AND a.cuenta_banco='" & b.Cuenta_Banco & "'").Rows(0)("descripcion"))
     End Sub
 
+    <Fact>
+    Public Sub Credito_en_letras_da_las_filas_que_su_pantalla_llena_y_relee_sus_lineas()
+        Dim vacio = Credito_BL.Listar_Todos_Detalles(0)
+        For Each c In {"no_registrado", "idprovision", "idtransaccion", "total_soles", "total_dolares", "analitico", "area_trabajo", "codigo_usuario_gasto_aprobacion"}
+            Assert.True(vacio.Columns.Contains(c), c)
+        Next
+        Dim cuotas = Credito_BL.Listar_Todos_Cuotas(0)
+        Assert.True(cuotas.Columns.Contains("cuota") AndAlso cuotas.Columns.Contains("fecha_vence") AndAlso cuotas.Columns.Contains("dia_nombre"))
+
+        Dim BE As New Credito_BE With {.Fecha = New Date(2026, 9, 1), .Importe = 50D, .Tipo_Cambio = 3.75D, .Glosa = "LETRA", .Codigo_Moneda = "01", .IdPersona = 1, .Tipo_Persona = 1,
+            .Detalles = New List(Of Credito_BE.DetalleBE) From {New Credito_BE.DetalleBE With {.Cuenta = "1212", .Codigo_Moneda = "01", .Importe = 50D, .Importe_Soles = 50D,
+            .Importe_Dolares = 13.33D, .Codigo_Documento = "", .Documento = "", .DH = "H", .Glosa = "SALDO", .Tipo_Cambio = 3.75D, .IdPersona = 1, .Tipo_Persona = 1,
+            .Fecha_Emision = New Date(2026, 9, 1)}}}
+        Dim Vou As New Voucher_BE With {.Fecha = BE.Fecha, .Anio = 2026, .Mes = 9, .Codigo_Libro = "LE", .Glosa = "LETRA", .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Moneda = "S",
+            .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("1231", "D", 50D), VoucherTests.Linea("1212", "H", 50D)}}
+        Dim id = Credito_BL.Nuevo(BE, Nothing, Vou, Nothing, Nothing)
+        Assert.Equal(Vou.IdVoucher, Credito_BL.Obtener_Cabecera(id).IdVoucher)
+        Assert.Equal("N", Voucher_BL.Obtener_Cabecera(Vou.IdVoucher).Asiento_Descuadrado)
+        Dim linea = Credito_BL.Listar_Todos_Detalles(id).Select("no_registrado='S'")(0)
+        Assert.Equal("1212", linea("cuenta"))
+        Assert.Equal(50D, CDec(linea("total_soles")))
+    End Sub
+
 End Class
