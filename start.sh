@@ -9,6 +9,8 @@ bash stubs/SqlServer/start.sh
 bash stubs/RabbitMQ/start.sh
 bash stubs/WhatsApp/start.sh
 grep -o '/var/lib/telvizo/[^"]*' 006_MantenimientosWin/src/App.config | sort -u | xargs mkdir -p
+# The company's certificate with which SPM signs the electronic tickets (a self-signed stand-in, made once).
+bash stubs/Certificado/crear.sh >/dev/null
 export MONO_IOMAP=all
 # The ticket printer that the code reaches through Shell("print /d:..."): the spool stand-in of stubs/Print.
 export PATH="$PWD/stubs/Print:$PATH"
