@@ -162,8 +162,9 @@ INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abrevi
     (5, 'AJUSTE POR INVENTARIO (INGRESO)', 'AJU-I', 'E', 0, 'S', 'N', 'N', 'N'),
     (6, 'AJUSTE POR INVENTARIO (SALIDA)', 'AJU-S', 'S', 0, 'N', 'N', 'N', 'N'),
     (7, 'SALIDA POR CONSIGNACION', 'CONS-S', 'S', 8, 'N', 'N', 'S', 'N'),
-    (8, 'INGRESO POR CONSIGNACION', 'CONS-I', 'E', 7, 'N', 'N', 'S', 'N');
-SELECT setval(pg_get_serial_sequence('mb_demo.almacen_movimiento', 'idmovimiento'), 8);
+    (8, 'INGRESO POR CONSIGNACION', 'CONS-I', 'E', 7, 'N', 'N', 'S', 'N'),
+    (9, 'INGRESO POR DEVOLUCION DE VENTA', 'DEV-VTA', 'E', 0, 'N', 'N', 'N', 'N');
+SELECT setval(pg_get_serial_sequence('mb_demo.almacen_movimiento', 'idmovimiento'), 9);
 INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT a.idalmacen, m.idmovimiento FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
 -- The administrator may read, write and annul every movement in the demo warehouses (only user Q edits privileges on screen)
 INSERT INTO mb_demo.almacen_privilegio (idalmacen, codigo_usuario, idmovimiento, flag_r, flag_w, flag_d) SELECT a.idalmacen, 'ADMIN', m.idmovimiento, 'S', 'S', 'S' FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;

@@ -146,6 +146,16 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>The sale's stock movement (VentaRapidaRetail.Grabar_Kardex) is the one the register's settings name, and it is an exit.</summary>
+    <Fact>
+    Public Sub Venta_saca_del_stock_con_el_movimiento_de_la_configuracion()
+        Dim kardex As New Kardex_BE With {.IdAlmacen = 1, .Fecha = Today, .Codigo_Documento = "PS", .Codigo_Moneda = "01", .Glosa = "SALIDA POR VENTA ",
+            .IdMovimiento = CInt(System.Configuration.ConfigurationManager.AppSettings("mov_sal_venta_pos")),
+            .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Secuencia = 1, .Fecha = Today, .Codigo_Producto = Venta.Producto, .Cantidad = 1, .flag_consignacion = ""}}}
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), kardex, Nothing)
+        Assert.Equal("S", Ejecutar("SELECT tipo_movimiento FROM kardex WHERE idtransaccion = @id", "@id", id))
+    End Sub
+
     ''' <summary>A currency exchange at the register (CambioDineroEdit new, as the closing and the menu open it): soles out, dollars in at the
     ''' rate of the settings.</summary>
     <Fact>
