@@ -634,7 +634,8 @@ namespace DevExpress.XtraEditors
             var host = new ToolStripControlHost(content) { AutoSize = false, Size = content.Size, Margin = Padding.Empty, Padding = Padding.Empty };
             GC.SuppressFinalize(host); // the content outlives the host: a finalized host would dispose it (and Mono fails doing so)
             drop.Items.Add(host);
-            drop.Closed += (s, e) => AfterClose();
+            // a handler's exception goes, once the drop-down is gone, where one raised by a window message goes, not out of Mono's message loop
+            drop.Closed += (s, e) => { try { AfterClose(); } catch (Exception ex) { BeginInvoke((Action)(() => Application.OnThreadException(ex))); } };
             RaisePopup();
             drop.Show(this, new Point(0, Height));
         }
