@@ -178,7 +178,7 @@ Partial Public Class Tran_Liquidacion_Edit
                     row("codigo_moneda") = cbMoneda.EditValue
                     row("centro_costo") = frm.BE.Centro_Costo
                     row("dh") = frm.BE.DH
-                    row("importe") = frm.BE.Importe
+                    row("importe") = frm.BE.Importe * If(frm.BE.DH = "H", -1, 1)
                     row("no_registrado") = "S"
                     row("tipo_cambio_original") = txtTipoCambio.EditValue
                     row("adelanto") = frm.BE.Adelanto
@@ -243,7 +243,7 @@ Partial Public Class Tran_Liquidacion_Edit
                 row("codigo_moneda") = cbMoneda.EditValue
                 row("centro_costo") = frm.BE.Centro_Costo
                 row("dh") = frm.BE.DH
-                row("importe") = frm.BE.Importe
+                row("importe") = frm.BE.Importe * If(frm.BE.DH = "H", -1, 1)
                 row("no_registrado") = "S"
                 row("tipo_cambio_original") = txtTipoCambio.EditValue
                 row("adelanto") = frm.BE.Adelanto

@@ -107,7 +107,11 @@ Public Class Credito_BL
             "d.importe_dolares, d.secuencia, d.fecha_emision, 'N', " & Resto &
             " FROM credito_detalle d JOIN credito c ON c.idcredito = d.idcredito LEFT JOIN plan_contable pc ON pc.cuenta = d.cuenta AND pc.anio = EXTRACT(YEAR FROM c.fecha) " &
             "LEFT JOIN persona p ON p.idpersona = d.idpersona WHERE d.idcredito = @id ORDER BY 1", "@id", CInt(Val(If(IdCredito, 0))))
-        ' The lines the screen adds start blank (text) or zero (numbers) where it sets nothing.
+        Return Vacias(t)
+    End Function
+
+    ''' <summary>The lines a screen adds to t start blank (text) or zero (numbers) where it sets nothing.</summary>
+    Friend Shared Function Vacias(ByVal t As DataTable) As DataTable
         For Each c As DataColumn In t.Columns
             c.DefaultValue = If(c.DataType Is GetType(String), CObj(""), If(c.DataType Is GetType(Date), CObj(DBNull.Value), Convert.ChangeType(0, c.DataType)))
         Next

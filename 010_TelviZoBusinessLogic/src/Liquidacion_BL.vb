@@ -19,8 +19,11 @@ Public Class Liquidacion_BL
     End Function
 
     Public Shared Function Listar_Todos_Detalles(ByVal IdLiquidacion As Object) As DataTable
-        Return Datos.Tabla("SELECT d.*, d.cuenta AS codigo, d.cuenta_nombre AS descripcion, d.dh AS tipo FROM liquidacion_detalle d WHERE d.idliquidacion = @id ORDER BY d.liquidacion_item",
-                           "@id", FilasCompras.Id(IdLiquidacion))
+        Return Credito_BL.Vacias(Datos.Tabla("SELECT d.*, d.cuenta AS codigo, d.cuenta_nombre AS descripcion, d.dh AS tipo, d.tipo_cambio AS tipo_cambio_original, " &
+                           "CAST('N' AS varchar(1)) AS adelanto, CAST('' AS varchar(150)) AS anexo, 0 AS idanexo, 0 AS idtransaccion, 0 AS cheque_item, " &
+                           "CASE WHEN d.codigo_moneda = '02' THEN d.importe * d.tipo_cambio ELSE d.importe END AS importe_soles, " &
+                           "CASE WHEN d.codigo_moneda = '02' THEN d.importe ELSE d.importe / NULLIF(d.tipo_cambio, 0) END AS importe_dolares " &
+                           "FROM liquidacion_detalle d WHERE d.idliquidacion = @id ORDER BY d.liquidacion_item", "@id", FilasCompras.Id(IdLiquidacion)))
     End Function
 
     Public Shared Function Obtener_Cabecera(ByVal IdLiquidacion As Object) As Liquidacion_BE
@@ -30,11 +33,11 @@ Public Class Liquidacion_BL
         Return BE
     End Function
 
-    ''' <summary>Inserts the settlement and its lines, with the voucher that records it (BE_Vou.IdVoucher when it has one); returns its id.</summary>
+    ''' <summary>Inserts the settlement and its lines, with the voucher that records it; returns its id.</summary>
     Public Shared Function Nuevo(ByVal BE As Liquidacion_BE, ByVal BE_Prov As List(Of Provision_BE.MovimientoBE), ByVal BE_Vou As Voucher_BE, ByVal BE_CtaBcoMov As List(Of Movimiento_Cuenta_Banco_BE)) As Integer
         Using l As New Datos.Lote()
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "CREACION")
-            If BE.IdVoucher = 0 Then BE.IdVoucher = Voucher(BE_Vou)
+            BE.IdVoucher = Voucher(l, BE, BE_Vou)
             BE.IdLiquidacion = l.Insertar("INSERT INTO liquidacion (" & Campos & ", idempresa, idauditoria) VALUES (@" & Campos.Replace(", ", ", @") & ", @e, @IdAuditoria)",
                                           Datos.DeBE(BE, "@e", Datos.IdEmpresa()))
             Detalles(l, BE)
@@ -46,7 +49,7 @@ Public Class Liquidacion_BL
     Public Shared Function Actualiza(ByVal BE As Liquidacion_BE, ByVal BE_Prov As List(Of Provision_BE.MovimientoBE), ByVal BE_Vou As Voucher_BE, ByVal BE_CtaBcoMov As List(Of Movimiento_Cuenta_Banco_BE)) As Boolean
         Using l As New Datos.Lote()
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "MODIFICACION")
-            If BE.IdVoucher = 0 Then BE.IdVoucher = Voucher(BE_Vou)
+            BE.IdVoucher = Voucher(l, BE, BE_Vou)
             If l.Ejecutar("UPDATE liquidacion SET " & String.Join(", ", Campos.Split(","c).Select(Function(c) c.Trim() & " = @" & c.Trim())) & ", idauditoria = @IdAuditoria " &
                           "WHERE idliquidacion = @IdLiquidacion", Datos.DeBE(BE)) = 0 Then Return False
             Detalles(l, BE)
@@ -72,10 +75,12 @@ Public Class Liquidacion_BL
         Next
     End Sub
 
-    Private Shared Function Voucher(ByVal BE_Vou As Voucher_BE) As Integer
-        If BE_Vou Is Nothing Then Return 0
-        Dim pr = BE_Vou.GetType().GetProperty("IdVoucher")
-        Return If(pr Is Nothing, 0, FilasCompras.Id(pr.GetValue(BE_Vou, Nothing)))
+    ''' <summary>Records (or rewrites) the voucher the screen built for the settlement; its id, or the one the settlement had.</summary>
+    Private Shared Function Voucher(ByVal l As Datos.Lote, ByVal BE As Liquidacion_BE, ByVal BE_Vou As Voucher_BE) As Integer
+        If BE_Vou Is Nothing Then Return BE.IdVoucher
+        If BE_Vou.IdVoucher = 0 Then BE_Vou.IdVoucher = BE.IdVoucher
+        Dim idv = Voucher_BL.Grabar(l, BE_Vou)
+        Return If(idv > 0, idv, BE.IdVoucher)
     End Function
 
 End Class

@@ -92,4 +92,20 @@ Public Class FinanzasContabilidadTests
         Assert.Equal(50D, CDec(linea("total_soles")))
     End Sub
 
+    <Fact>
+    Public Sub Liquidacion_graba_su_asiento_y_relee_sus_lineas_con_importes()
+        Dim Linea = Function(c As String, dh As String) New Liquidacion_BE.DetalleBE With {.Cuenta = c, .DH = dh, .Importe = If(dh = "H", -80D, 80D), .Tipo_Cambio = 3.75D,
+            .Codigo_Moneda = "01", .No_Registrado = "S", .IdPersona = 2, .Tipo_Persona = 2, .Glosa = "LIQ", .Codigo_Documento = "", .Documento = ""}
+        Dim BE As New Liquidacion_BE With {.Fecha = New Date(2026, 10, 5), .Glosa = "LIQ", .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .IdPersona = 2, .Tipo_Persona = 2,
+            .Codigo_Estado = "01", .Detalles = New List(Of Liquidacion_BE.DetalleBE) From {Linea("4212", "D"), Linea("1041", "H")}}
+        Dim Vou As New Voucher_BE With {.Fecha = BE.Fecha, .Anio = 2026, .Mes = 10, .Codigo_Libro = "LI", .Glosa = "LIQ", .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Moneda = "S",
+            .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("4212", "D", 80D), VoucherTests.Linea("1041", "H", 80D)}}
+        Dim id = Liquidacion_BL.Nuevo(BE, Nothing, Vou, Nothing)
+        Assert.True(Vou.IdVoucher > 0)
+        Assert.Equal(Vou.IdVoucher, Liquidacion_BL.Obtener_Cabecera(id).IdVoucher)
+        Dim haber = Liquidacion_BL.Listar_Todos_Detalles(id).Select("dh='H'")(0)
+        Assert.Equal(-80D, CDec(haber("importe_soles")))
+        Assert.Equal(0, CInt(haber("idanexo")))
+    End Sub
+
 End Class
