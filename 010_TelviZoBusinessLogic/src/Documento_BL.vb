@@ -2,14 +2,17 @@
 ''' type is for) and their reasons (table documento_motivo).</summary>
 Public Class Documento_BL
 
-    Private Const Columnas As String = "codigo_documento, documento, abreviado, dh, codigo_tributario, COALESCE(comentario, '') AS comentario, codigo_estado, idauditoria, " &
+    Private Const Columnas As String = "codigo_documento, documento, abreviado, dh, codigo_tributario, comentario, codigo_estado, idauditoria, " &
         "flag_sistema, flag_serie, flag_credito, flag_almacen, flag_venta, flag_letra_cobrar, flag_letra, flag_notacredito, flag_notadebito, flag_dua, flag_rph, " &
         "flag_igv, autogenera, flag_coa, flag_os, flag_pos, flag_cotizacion, flag_percepcion, flag_honorarios, flag_compra, flag_gasto, flag_retencion, " &
         "flag_pagoadelantado, flag_letraxcobrar, flag_opago, flag_fact_electronica, flag_requerimiento, flag_oc"
 
+    ''' <summary>The columns as they are read: a document's comment is never null.</summary>
+    Private Shared ReadOnly Lectura As String = Columnas.Replace(" comentario,", " COALESCE(comentario, '') AS comentario,")
+
     ''' <summary>Document types with every column; Filtro is given SQL (e.g. "flag_venta='S'").</summary>
     Public Shared Function Listar_Todos(ByVal Filtro As String) As DataTable
-        Dim dt = Datos.Tabla("SELECT " & Columnas & " FROM documento WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY codigo_documento")
+        Dim dt = Datos.Tabla("SELECT " & Lectura & " FROM documento WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY codigo_documento")
         dt.Columns.Add("id_color", GetType(Integer))
         For Each r As DataRow In dt.Rows
             Dim e = If(General.TB_Estados Is Nothing, Nothing, General.TB_Estados.Select("codigo_estado='" & CStr(r("codigo_estado")) & "'"))
@@ -20,7 +23,7 @@ Public Class Documento_BL
     End Function
 
     Public Shared Function Obtener(ByVal Codigo_Documento As String) As Documento_BE
-        Return Datos.Obtener(Of Documento_BE)("SELECT " & Columnas & " FROM documento WHERE codigo_documento = @c", "@c", Codigo_Documento)
+        Return Datos.Obtener(Of Documento_BE)("SELECT " & Lectura & " FROM documento WHERE codigo_documento = @c", "@c", Codigo_Documento)
     End Function
 
     ''' <summary>The document type as the point of sale reads it (same table, same database).</summary>
