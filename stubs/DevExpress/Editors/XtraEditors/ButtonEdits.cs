@@ -611,10 +611,13 @@ namespace DevExpress.XtraEditors
         public PopupContainerEdit()
         {
             if (Box != null) { Box.ReadOnly = true; Box.Click += (s, e) => ShowPopup(); }
-            if (Properties.Buttons.Count == 0) Properties.Buttons.Add(new EditorButton(ButtonPredefines.Combo));
+            if (Properties.Buttons.Count == 0) Properties.Buttons.Add(ownButton = new EditorButton(ButtonPredefines.Combo));
         }
 
-        protected override bool ShowsButton(EditorButton b) => true;
+        readonly EditorButton ownButton;
+
+        /// <summary>The arrow added here gives way to the buttons a designer adds (one arrow, not two).</summary>
+        protected override bool ShowsButton(EditorButton b) => b != ownButton || Properties.Buttons.Count == 1;
 
         protected override void OnButtonClick(EditorButton button)
         {

@@ -339,6 +339,15 @@ namespace DevExpress.XtraEditors.Repository
     {
         public RepositoryItemTimeEdit() { Mask.EditMask = "T"; }
         public override BaseEdit CreateEditor() => new TimeEdit();
+
+        /// <summary>A time shows as its mask lays it out ("hh:mm tt"), without the date it is stored on, unless a display format is set.</summary>
+        protected override string FormatValue(object editValue)
+        {
+            if (editValue is TimeSpan ts) editValue = DateTime.Today.Add(ts);
+            if (DisplayFormat.FormatType == FormatType.None && editValue is DateTime d)
+                try { return d.ToString(string.IsNullOrEmpty(Mask.EditMask) ? "T" : Mask.EditMask); } catch (FormatException) { }
+            return base.FormatValue(editValue);
+        }
     }
 
     public class RepositoryItemCalcEdit : RepositoryItemPopupBase
