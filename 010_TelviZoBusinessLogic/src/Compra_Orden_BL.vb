@@ -20,7 +20,7 @@ Public Class Compra_Orden_BL
         "a.flag_aprobado, a.codigo_estado, e.estado, am.usuario, am.usuario AS idusuario, a.usuario_aprobador AS aprobador, a.usuario_aprobador_ppto, " &
         "a.flag_ppto, DATEDIFF(day, GETDATE(), a.fecha_entrega) AS dias_restantes, a.obs_atendido, a.obs_cerrado, a.obs_rechazado, " &
         "a.flag_complementaria, a.nroordenorigen AS NroOrdenOrigen, a.flag_sin_interface, a.mes_gasto AS mes_ppto, COALESCE(a.flag_comparativo, 'N') AS flag_comparativo, a.observacion, " &
-        "a.flag_predistribuida, a.local_exterior, a.idbandeja, a.importe_total, a.importe_impuesto, a.idempresa, " &
+        "a.flag_predistribuida, a.local_exterior, a.idbandeja, a.importe_total, a.importe_impuesto, a.idempresa, a.idtipo_costeo_importacion, a.porcentaje, " &
         "(SELECT MIN(al.almacen) FROM compras_orden_detalle x JOIN almacen al ON al.idalmacen = x.idalmacen WHERE x.idorden = a.idorden) AS almacen " &
         "FROM compras_orden_cabecera a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN persona p ON p.idpersona = a.idpersona " &
         "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
@@ -36,7 +36,7 @@ Public Class Compra_Orden_BL
         "pr.categoria, pr.linea, pr.precio AS pvp, (SELECT MIN(c.codigo_compra) FROM producto_compra c WHERE c.codigo_producto = b.codigo_producto) AS codigo_compra, " &
         "(SELECT MAX(pa.descripcion) FROM partida pa WHERE pa.partida = b.partida) AS nombre_partida, CAST(NULL AS varchar(250)) AS titulo_uso, 0 AS idauditoria_proforma, " &
         "CAST(0 AS numeric(18,4)) AS cantidad_proforma, CAST(0 AS numeric(18,4)) AS cantidad_atendida_proforma, CAST(0 AS numeric(18,4)) AS cantidad_oc_solicitada, " &
-        "CAST(0 AS numeric(18,4)) AS cantidad_oc_proformada, CAST(0 AS numeric(18,4)) AS gm FROM compras_orden_detalle b LEFT JOIN almacen al ON al.idalmacen = b.idalmacen " &
+        "CAST(0 AS numeric(18,4)) AS cantidad_oc_proformada, CAST(0 AS numeric(18,4)) AS gm, (SELECT o.codigo_moneda FROM compras_orden_cabecera o WHERE o.idorden = b.idorden) AS codigo_moneda FROM compras_orden_detalle b LEFT JOIN almacen al ON al.idalmacen = b.idalmacen " &
         "LEFT JOIN producto pr ON pr.codigo_producto = b.codigo_producto LEFT JOIN compras_solicitud_detalle sd ON sd.idsolicitud = b.idsolicitud AND sd.codigo_producto = b.codigo_producto AND sd.idalmacen = b.idalmacen " &
         "LEFT JOIN compras_solicitud_cabecera sc ON sc.idsolicitud = b.idsolicitud"
 
