@@ -603,6 +603,7 @@ namespace DevExpress.XtraEditors
     public class PopupContainerEdit : PopupBaseEdit
     {
         ToolStripDropDown drop;
+        Control shown;
 
         protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemPopupContainerEdit();
         public new RepositoryItemPopupContainerEdit Properties => (RepositoryItemPopupContainerEdit)base.Properties;
@@ -626,20 +627,22 @@ namespace DevExpress.XtraEditors
         {
             var content = PopupContent;
             if (content == null || IsPopupOpen || !RaiseQueryPopUp() || IsPopupOpen) return; // a QueryPopUp handler may have shown it already
+            shown = content;
             content.Visible = true;
             content.Location = Point.Empty; // Mono's host keeps the control where its form had it (a blank band above it)
             drop = new ToolStripDropDown { AutoClose = Properties.CloseOnOuterMouseClick, Padding = Padding.Empty };
             var host = new ToolStripControlHost(content) { AutoSize = false, Size = content.Size, Margin = Padding.Empty, Padding = Padding.Empty };
             GC.SuppressFinalize(host); // the content outlives the host: a finalized host would dispose it (and Mono fails doing so)
             drop.Items.Add(host);
-            drop.Closed += (s, e) => AfterClose();
+            // a handler's exception goes, once the drop-down is gone, where one raised by a window message goes, not out of Mono's message loop
+            drop.Closed += (s, e) => { try { AfterClose(); } catch (Exception ex) { BeginInvoke((Action)(() => Application.OnThreadException(ex))); } };
             RaisePopup();
             drop.Show(this, new Point(0, Height));
         }
 
         void AfterClose()
         {
-            var content = PopupContent;
+            var content = shown; // not PopupContent again: a checked combo would reload its list before reading the checks
             if (drop != null) { var d = drop; drop = null; d.Items.Clear(); BeginInvoke((Action)d.Dispose); } // not inside its own Closed event
             if (content != null) content.Visible = false;
             OnPopupClosed();
@@ -683,8 +686,9 @@ namespace DevExpress.XtraEditors
 
         protected override void OnPopupClosed()
         {
-            for (int i = 0; i < list.Items.Count && i < Properties.Items.Count; i++)
-                Properties.Items[i].CheckState = list.GetItemChecked(i) ? CheckState.Checked : CheckState.Unchecked;
+            var items = Properties.Items.ToList(); // by position: Items[i] finds an item by its value
+            for (int i = 0; i < list.Items.Count && i < items.Count; i++)
+                items[i].CheckState = list.GetItemChecked(i) ? CheckState.Checked : CheckState.Unchecked;
             RefreshEditValue();
         }
 
