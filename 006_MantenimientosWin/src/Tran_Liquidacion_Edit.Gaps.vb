@@ -188,15 +188,15 @@ Partial Public Class Tran_Liquidacion_Edit
                     ' local and 28.57 dollars. Unless the currency is "02", a non-zero tipo_cambio
                     ' is needed.
                     If row("codigo_moneda") = "01" Then
-                        row("importe_soles") = row("importe")
+                        row("importe_soles") = Math.Abs(row("importe"))
                     Else
-                        row("importe_soles") = row("importe") * row("tipo_cambio")
+                        row("importe_soles") = Math.Abs(row("importe")) * row("tipo_cambio")
                     End If
 
                     If row("codigo_moneda") = "02" Then
-                        row("importe_dolares") = row("importe")
+                        row("importe_dolares") = Math.Abs(row("importe"))
                     Else
-                        row("importe_dolares") = row("importe") / row("tipo_cambio")
+                        row("importe_dolares") = Math.Abs(row("importe")) / row("tipo_cambio")
                     End If
 
                     ' Account takes precedence over budget item, which takes precedence over
@@ -250,15 +250,15 @@ Partial Public Class Tran_Liquidacion_Edit
 
 
                 If row("codigo_moneda") = "01" Then
-                    row("importe_soles") = row("importe")
+                    row("importe_soles") = Math.Abs(row("importe"))
                 Else
-                    row("importe_soles") = row("importe") * row("tipo_cambio")
+                    row("importe_soles") = Math.Abs(row("importe")) * row("tipo_cambio")
                 End If
 
                 If row("codigo_moneda") = "02" Then
-                    row("importe_dolares") = row("importe")
+                    row("importe_dolares") = Math.Abs(row("importe"))
                 Else
-                    row("importe_dolares") = row("importe") / row("tipo_cambio")
+                    row("importe_dolares") = Math.Abs(row("importe")) / row("tipo_cambio")
                 End If
 
                 row("codigo") = IIf(frm.BE.Cuenta <> "", frm.BE.Cuenta, IIf(frm.BE.Partida <> "", frm.BE.Partida, frm.BE.Codigo_Concepto))

@@ -21,8 +21,8 @@ Public Class Liquidacion_BL
     Public Shared Function Listar_Todos_Detalles(ByVal IdLiquidacion As Object) As DataTable
         Return Credito_BL.Vacias(Datos.Tabla("SELECT d.*, d.cuenta AS codigo, d.cuenta_nombre AS descripcion, d.dh AS tipo, d.tipo_cambio AS tipo_cambio_original, " &
                            "CAST('N' AS varchar(1)) AS adelanto, CAST('' AS varchar(150)) AS anexo, 0 AS idanexo, 0 AS idtransaccion, 0 AS cheque_item, " &
-                           "CASE WHEN d.codigo_moneda = '02' THEN d.importe * d.tipo_cambio ELSE d.importe END AS importe_soles, " &
-                           "CASE WHEN d.codigo_moneda = '02' THEN d.importe ELSE d.importe / NULLIF(d.tipo_cambio, 0) END AS importe_dolares " &
+                           "CASE WHEN d.codigo_moneda = '02' THEN ABS(d.importe) * d.tipo_cambio ELSE ABS(d.importe) END AS importe_soles, " &
+                           "CASE WHEN d.codigo_moneda = '02' THEN ABS(d.importe) ELSE ABS(d.importe) / NULLIF(d.tipo_cambio, 0) END AS importe_dolares " &
                            "FROM liquidacion_detalle d WHERE d.idliquidacion = @id ORDER BY d.liquidacion_item", "@id", FilasCompras.Id(IdLiquidacion)))
     End Function
 

@@ -104,7 +104,7 @@ Public Class FinanzasContabilidadTests
         Assert.True(Vou.IdVoucher > 0)
         Assert.Equal(Vou.IdVoucher, Liquidacion_BL.Obtener_Cabecera(id).IdVoucher)
         Dim haber = Liquidacion_BL.Listar_Todos_Detalles(id).Select("dh='H'")(0)
-        Assert.Equal(-80D, CDec(haber("importe_soles")))
+        Assert.Equal(80D, CDec(haber("importe_soles")))
         Assert.Equal(0, CInt(haber("idanexo")))
     End Sub
 
