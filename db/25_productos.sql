@@ -92,9 +92,9 @@ CREATE TABLE mb_demo.orden_desarrollo_talla_color (idod int NOT NULL, idcolor in
     PRIMARY KEY (idod, idcolor, idtalla));
 
 INSERT INTO mb_demo.unidad_medida (codigo_unimed, unidad_medida, abreviado, codigo_tributario, flag_predeterminado) VALUES
-    ('UND', 'UNIDAD', 'UND', 'NIU', 'S'), ('KG', 'KILOGRAMO', 'KG', 'KGM', 'N'), ('MT', 'METRO', 'MT', 'MTR', 'N'), ('CJA', 'CAJA', 'CJA', 'BX', 'N');
+    ('01', 'UNIDAD', 'UND', 'NIU', 'S'), ('02', 'KILOGRAMO', 'KG', 'KGM', 'N'), ('03', 'METRO', 'MT', 'MTR', 'N'), ('04', 'CAJA', 'CJA', 'BX', 'N');
 INSERT INTO mb_demo.unidad_medida_detalle (codigo_unimed, codigo_presentacion, presentacion, abreviado, factor_alm_dividir_entre, factor_alm_multiplica_por, flag_predeterminado) VALUES
-    ('UND', 1, 'UNIDAD', 'UND', 1, 1, 'S'), ('CJA', 1, 'CAJA X 12', 'CJA12', 1, 12, 'S'), ('KG', 1, 'KILOGRAMO', 'KG', 1, 1, 'S'), ('MT', 1, 'METRO', 'MT', 1, 1, 'S');
+    ('01', 1, 'UNIDAD', 'UND', 1, 1, 'S'), ('04', 1, 'CAJA X 12', 'CJA12', 1, 12, 'S'), ('02', 1, 'KILOGRAMO', 'KG', 1, 1, 'S'), ('03', 1, 'METRO', 'MT', 1, 1, 'S');
 INSERT INTO mb_demo.tipo_producto (tipo_producto, descripcion) VALUES (1, 'MERCADERIA'), (2, 'PRODUCTO TERMINADO'), (3, 'MATERIA PRIMA'),
     (4, 'SUMINISTRO'), (5, 'SERVICIO'), (6, 'ENVASE');
 INSERT INTO mb_demo.familia_segmento_sunat (idsegmento_sunat, codigo_segmento, segmento_sunat) VALUES (1, '53', 'ROPA, MALETAS Y PRODUCTOS DE ASEO PERSONAL');
@@ -120,15 +120,15 @@ SELECT setval(pg_get_serial_sequence('mb_demo.' || t, c), 100) FROM (VALUES ('fa
 INSERT INTO mb_demo.producto (codigo_producto, producto, nombre_producto, abreviado, codigo_unimed, codigo_categoria, codigo_linea, codigo_sublinea, idgrupo,
     codigo_marca, codigo_barras, codigo_padre, producto_padre, secuencia_producto, codigotemporada, idcoleccion, categoria, linea, sublinea, grupo, marca,
     unidad_medida, temporada, coleccion, color, talla, origen, precio) VALUES
-    ('1000100001', 'JEAN CLASICO AZUL 30', 'JEAN CLASICO', 'JEAN AZ 30', 'UND', 1, 1, 1, 1, 1, '7750000000011', '10001000', 'JEAN CLASICO', 1, 1, 1,
+    ('1000100001', 'JEAN CLASICO AZUL 30', 'JEAN CLASICO', 'JEAN AZ 30', '01', 1, 1, 1, 1, 1, '7750000000011', '10001000', 'JEAN CLASICO', 1, 1, 1,
      'ROPA', 'PANTALONES', 'JEANS', 'CLASICO', 'TELVIZO', 'UNIDAD', 'VERANO', 'BASICA', 'AZUL', '30', 'NACIONAL', 89.90),
-    ('1000100002', 'JEAN CLASICO NEGRO 32', 'JEAN CLASICO', 'JEAN NG 32', 'UND', 1, 1, 1, 1, 1, '7750000000028', '10001000', 'JEAN CLASICO', 2, 1, 1,
+    ('1000100002', 'JEAN CLASICO NEGRO 32', 'JEAN CLASICO', 'JEAN NG 32', '01', 1, 1, 1, 1, 1, '7750000000028', '10001000', 'JEAN CLASICO', 2, 1, 1,
      'ROPA', 'PANTALONES', 'JEANS', 'CLASICO', 'TELVIZO', 'UNIDAD', 'VERANO', 'BASICA', 'NEGRO', '32', 'NACIONAL', 89.90),
-    ('2000100001', 'ZAPATILLA URBANA', 'ZAPATILLA URBANA', 'ZAP URB', 'UND', 2, 1, 1, NULL, 2, '7750000000035', NULL, NULL, 1, 2, 1,
+    ('2000100001', 'ZAPATILLA URBANA', 'ZAPATILLA URBANA', 'ZAP URB', '01', 2, 1, 1, NULL, 2, '7750000000035', NULL, NULL, 1, 2, 1,
      'CALZADO', 'ZAPATILLAS', 'URBANAS', NULL, 'GENERICA', 'UNIDAD', 'INVIERNO', 'BASICA', NULL, NULL, 'IMPORTADO', 149.00);
 -- The model (parent) of the two jeans, that the parent-product pickers list (flag_padre 'S').
 INSERT INTO mb_demo.producto (codigo_producto, producto, nombre_producto, abreviado, codigo_unimed, codigo_categoria, codigo_linea, codigo_sublinea, idgrupo,
     codigo_marca, flag_padre, secuencia_producto, codigotemporada, idcoleccion, categoria, linea, sublinea, grupo, marca, unidad_medida, temporada, coleccion, origen, precio)
-    VALUES ('10001000', 'JEAN CLASICO', 'JEAN CLASICO', 'JEAN CLASICO', 'UND', 1, 1, 1, 1, 1, 'S', 0, 1, 1, 'ROPA', 'PANTALONES', 'JEANS', 'CLASICO', 'TELVIZO',
+    VALUES ('10001000', 'JEAN CLASICO', 'JEAN CLASICO', 'JEAN CLASICO', '01', 1, 1, 1, 1, 1, 'S', 0, 1, 1, 'ROPA', 'PANTALONES', 'JEANS', 'CLASICO', 'TELVIZO',
     'UNIDAD', 'VERANO', 'BASICA', 'NACIONAL', 89.90) ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.producto_caracteristica (codigo_producto, idcaracteristica, iditem) VALUES ('1000100001', 17, 1), ('1000100001', 18, 3), ('1000100002', 17, 2), ('1000100002', 18, 4);

@@ -9,7 +9,7 @@ Public Class OrdenAlmacenTests
 
     Private Shared Function Linea(ByVal Producto As String, ByVal Cantidad As Decimal) As Compra_Orden_BE.DetalleBE
         Return New Compra_Orden_BE.DetalleBE With {.Codigo_Producto = Producto, .Descripcion_Articulo = "PRODUCTO " & Producto, .Cantidad = Cantidad,
-                                                   .Precio_Unitario = 2, .Precio_Total = 2 * Cantidad, .Codigo_UniMed = "UND", .idalmacen = 1, .fecha_entrega = Today}
+                                                   .Precio_Unitario = 2, .Precio_Total = 2 * Cantidad, .Codigo_UniMed = "01", .idalmacen = 1, .fecha_entrega = Today}
     End Function
 
     <Fact>

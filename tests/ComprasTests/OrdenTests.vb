@@ -10,7 +10,7 @@ Public Class OrdenTests
         Dim BE As New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today.AddDays(5), .Codigo_Moneda = "01", .Tipo_Cambio = 3.5D,
                                             .Importe_Total = 118, .Importe_Impuesto = 18, .Codigo_Estado = "03", .titulo_uso = "PRUEBA", .Local_Exterior = Local_Exterior}
         BE.Detalles = New List(Of Compra_Orden_BE.DetalleBE) From {New Compra_Orden_BE.DetalleBE With {.Codigo_Producto = Producto, .Descripcion_Articulo = "PAPEL BOND A4",
-                      .Cantidad = 10, .Precio_Unitario = 10, .Precio_Total = 100, .Codigo_UniMed = "UND", .idalmacen = 1, .IdSolicitud = IdSolicitud, .fecha_entrega = Today.AddDays(5)}}
+                      .Cantidad = 10, .Precio_Unitario = 10, .Precio_Total = 100, .Codigo_UniMed = "01", .idalmacen = 1, .IdSolicitud = IdSolicitud, .fecha_entrega = Today.AddDays(5)}}
         Return Compra_Orden_BL.Nuevo(BE, Nothing, Nothing)
     End Function
 

@@ -10,7 +10,7 @@ Public Class SolicitudTests
         Dim BE As New Compra_Solicitud_BE With {.Fecha_Solicitud = Today, .Fecha_entrega = Today.AddDays(3), .Codigo_moneda = "01", .Tipo_cambio = 3.5D,
                                                 .Titulo_uso = "PRUEBA COMPRAS", .Codigo_Estado = "03"}
         BE.Detalles = New List(Of Compra_Solicitud_BE.DetalleBE) From {New Compra_Solicitud_BE.DetalleBE With {.Codigo_Producto = Producto, .Descripcion_Articulo = "PAPEL BOND A4",
-                      .IdAlmacen = 1, .Cantidad_Solicitada = 10, .Codigo_UniMed = "UND", .Importe_total = 500}}
+                      .IdAlmacen = 1, .Cantidad_Solicitada = 10, .Codigo_UniMed = "01", .Importe_total = 500}}
         Return Compra_Solicitud_BL.Nuevo(BE, Nothing)
     End Function
 

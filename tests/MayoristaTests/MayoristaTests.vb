@@ -86,7 +86,7 @@ Public Class MayoristaTests
     Public Sub Comodato_presta_un_activo_en_la_ruta()
         Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 1})
         Dim be As New Comodato_BE With {.Codigo_documento = "001", .Serie = 1, .Idpersona = 3, .Idvendedor = 1, .IdOrdenDistribucion = od, .Fecha_emision = Today,
-            .Detalles = New List(Of Comodato_BE.detalleBE)({New Comodato_BE.detalleBE With {.codigo_producto = "1000100002", .Cantidad = 3, .Codigo_unimed = "UND"}})}
+            .Detalles = New List(Of Comodato_BE.detalleBE)({New Comodato_BE.detalleBE With {.codigo_producto = "1000100002", .Cantidad = 3, .Codigo_unimed = "01"}})}
         Dim id = Comodato_BL.nuevo(be)
         Assert.Equal(od, Comodato_BL.traerCabeceraPorID(id).IdOrdenDistribucion)
         Assert.Equal(3D, CDec(Comodato_BL.liquidacionComodato(od).Rows(0)("cantidad")))

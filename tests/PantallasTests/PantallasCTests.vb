@@ -89,7 +89,7 @@ Public Class PantallasCTests
         Dim transito = Almacen("HC TRANSITO"), destino = Almacen("HC DESTINO")
         Dim idk = CInt(Ejecutar("INSERT INTO kardex (idalmacen, idalmacen_destino, codigo_documento, numero_serie, numero_documento, fecha, idmovimiento, tipo_movimiento, codigo_estado) " &
                                 "VALUES (@t, @d, '007', 1, 77, @f, 3, 'E', '09') RETURNING idkardex", "@t", transito, "@d", destino, "@f", Now))
-        Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad) VALUES (@k, 1, 'HC-A', 'UND', 5), (@k, 2, 'HC-B', 'UND', 2)", "@k", idk)
+        Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad) VALUES (@k, 1, 'HC-A', '01', 5), (@k, 2, 'HC-B', '01', 2)", "@k", idk)
         Try
             Using pantalla As New RecepcionDespachosPicking
                 ' As RecepcionDespachos opens it for module 5008 after "picking" is chosen.

@@ -31,7 +31,7 @@ Public Class PantallasComprasInventarioTests
         Dim producto = "E" & Now.Ticks
         Dim orden As New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
             .Detalles = New List(Of Compra_Orden_BE.DetalleBE) From {New Compra_Orden_BE.DetalleBE With {.Codigo_Producto = producto, .Cantidad = 10, .Cantidad_Atendida = 4,
-                .Precio_Unitario = 3, .Precio_Total = 30, .Codigo_UniMed = "UND", .idalmacen = 1}}}
+                .Precio_Unitario = 3, .Precio_Total = 30, .Codigo_UniMed = "01", .idalmacen = 1}}}
         Dim id = Compra_Orden_BL.Nuevo(orden, Nothing, Nothing)
         Using pantalla As New ParteEdit
             pantalla.IdRegistro = 0

@@ -9,7 +9,7 @@ Public Class ProductoTests
     Public Sub Producto_grabado_bajo_su_familia_se_obtiene()
         Dim codigo = "T" & New Random().Next(100000000, 999999999).ToString()
         Assert.Equal(0, Producto_BL.Contar_Registro(codigo, 0, 0, 0, 0))
-        Dim BE As New Producto_BE With {.Codigo_Producto = codigo, .Producto = "POLO PRUEBA " & codigo, .Codigo_UniMed = "UND", .Idcategoria = 1, .Idlinea = 1,
+        Dim BE As New Producto_BE With {.Codigo_Producto = codigo, .Producto = "POLO PRUEBA " & codigo, .Codigo_UniMed = "01", .Idcategoria = 1, .Idlinea = 1,
                                         .Idsublinea = 1, .Codigo_Marca = 1, .Codigo_Estado = "01", .Flag_Inafecto = "N", .Codigo_Barras = codigo,
                                         .Compras = New List(Of Producto_BE.CompraBE) From {New Producto_BE.CompraBE With {.Codigo_Compra = "C-" & codigo}}}
         Assert.True(Producto_BL.Nuevo(BE))
