@@ -222,11 +222,13 @@ namespace DevExpress.XtraGrid
                 CloseEditor(false);
                 if (Table.IsCurrentCellInEditMode) Table.CancelEdit();
                 var now = v.VisibleColumns.ToList();
+                bool rebuilt = false;
                 // A Boolean column shows checkboxes: built again once the bound data tells a column's type.
                 if (!now.SequenceEqual(columns) || Table.Columns.Count != now.Count
                     || now.Where((c, i) => IsCheck(v, c) != Table.Columns[i] is DataGridViewCheckBoxColumn).Any())
                 {
                     Table.Columns.Clear();
+                    rebuilt = true;
                     columns = now;
                     foreach (var c in columns)
                     {
@@ -247,8 +249,9 @@ namespace DevExpress.XtraGrid
                 var gv = v as GridView;
                 Table.MultiSelect = gv?.OptionsSelection.MultiSelect ?? false;
                 Table.ReadOnly = false;
-                Table.RowCount = 0;
-                if (Table.Columns.Count > 0) Table.RowCount = v.RowCount + (v.ShowsNewItemRow ? 1 : 0); // a table with no columns takes no rows
+                int n = Table.Columns.Count > 0 ? v.RowCount + (v.ShowsNewItemRow ? 1 : 0) : 0; // a table with no columns takes no rows
+                // the same rows stay (a row posted while the table commits an edit and moves on must keep its cells)
+                if (rebuilt || Table.RowCount != n) { Table.RowCount = 0; Table.RowCount = n; }
                 Table.Invalidate();
                 string footer = gv?.FooterText();
                 Footer.Text = footer ?? "";
