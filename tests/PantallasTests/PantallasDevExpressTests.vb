@@ -5,7 +5,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports Mantenimientos.Win
 
 ''' <summary>Jobs of 006 screens that rest on the DevExpress stand-in (issue 27): a pick in a finder, the bar of a
-''' designer that leaves its dock controls undocked, a grid's new-item row, a bound grid given new columns.</summary>
+''' designer that leaves its dock controls undocked, a grid's new-item row, a bound grid given new columns, a pivot's fields
+''' moved out of the filter area, a checked combo's ticks, a time column.</summary>
 Public Class PantallasDevExpressTests
 
     Public Sub New()
@@ -94,6 +95,56 @@ Public Class PantallasDevExpressTests
             Ejecutar("DELETE FROM puntos_movimiento WHERE idtarjeta = @t", "@t", id)
             Ejecutar("DELETE FROM puntos_tarjeta WHERE idtarjeta = @t", "@t", id)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub ProfundidadMuestraLasVentasDeLosCamposLlevadosAFilasYDatos()
+        Using pantalla As New DMProfundidad
+            pantalla.Show()
+            Ctl(pantalla, "deFechaInicio").EditValue = New Date(2000, 1, 1)
+            Dim pivot As Control = Ctl(pantalla, "PivotGridControl1")
+            ' The designer leaves every field in the filter area: the user takes Sucursal to the rows and the net sale to the data.
+            Dim menu = DirectCast(pivot.GetType().GetField("areaMenu", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pivot), ContextMenuStrip)
+            For Each campo In {"Sucursal|Filas", "Venta Neta Actual|Datos"}
+                pivot.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of Button)().Single(Function(b) b.Text = campo.Split("|"c)(0)).PerformClick()
+                menu.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = campo.Split("|"c)(1)).PerformClick()
+                menu.Close()
+                Application.DoEvents()
+            Next
+            pantalla.Buscar()
+            Dim trabajo = DirectCast(Ctl(pantalla, "BackgroundWorker1"), System.ComponentModel.BackgroundWorker), limite = Now.AddSeconds(60)
+            Do While (trabajo.IsBusy OrElse pivot.GetType().GetProperty("DataSource").GetValue(pivot) Is Nothing) AndAlso Now < limite
+                Application.DoEvents()
+            Loop
+            Dim celdas = Tabla(pivot)
+            Assert.Equal({"Sucursal", "Venta Neta Actual"}, celdas.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
+            Assert.Contains("SEDE PRINCIPAL", celdas.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DocumentosDeVentasFiltraPorElAlmacenMarcadoEnSuLista()
+        Using pantalla As New BuscarDocumentosVentas
+            pantalla.Show()
+            Dim almacenes As DevExpress.XtraEditors.CheckedComboBoxEdit = Ctl(pantalla, "cboSucursal")
+            almacenes.ShowPopup()
+            ' the user ticks the warehouse in the drop-down's list and closes it
+            Dim casillas = DirectCast(almacenes.GetType().GetField("list", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(almacenes), CheckedListBox)
+            casillas.SetItemChecked(casillas.Items.Cast(Of Object)().ToList().FindIndex(Function(i) i.ToString() = "ALMACEN PRINCIPAL"), True)
+            almacenes.ClosePopup()
+            Assert.Equal("1", CStr(almacenes.EditValue))
+            Assert.Equal("ALMACEN PRINCIPAL", almacenes.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LosHorariosMuestranSusHorasDeEntradaYSalida()
+        Using pantalla As New RegistrarHorario
+            pantalla.Show()
+            Dim vista = DirectCast(Ctl(pantalla, "GridView1"), GridView)
+            Dim fila = Enumerable.Range(0, vista.RowCount).Single(Function(i) CStr(vista.GetRowCellValue(i, "horario")) = "OFICINA 09:00-18:00")
+            Assert.Equal(New Date(1900, 1, 1, 9, 0, 0).ToString("hh:mm tt"), vista.GetRowCellDisplayText(fila, "luning"))
+        End Using
     End Sub
 
 End Class
