@@ -98,14 +98,14 @@ Public Class Compensacion_BL
     ''' <summary>Lines of the compensation with the names of account, person and document, amounts in both currencies and
     ''' codigo/tipo (C account, P item, O concept) for the screens' lookups.</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal IdCompensacion As Object) As DataTable
-        Return Datos.Tabla("SELECT a.*, CASE WHEN COALESCE(a.partida, '') <> '' THEN 'P' WHEN a.codigo_concepto <> 0 THEN 'O' ELSE 'C' END AS tipo, " &
+        Return Credito_BL.Vacias(Datos.Tabla("SELECT a.*, 0 AS cheque_item, 0 AS idauditoria_cheque_recibo, CASE WHEN COALESCE(a.partida, '') <> '' THEN 'P' WHEN a.codigo_concepto <> 0 THEN 'O' ELSE 'C' END AS tipo, " &
             "CASE WHEN COALESCE(a.partida, '') <> '' THEN a.partida WHEN a.codigo_concepto <> 0 THEN CAST(a.codigo_concepto AS varchar(10)) ELSE a.cuenta END AS codigo, " &
             "pc.descripcion, p.persona, d.abreviado || ' ' || COALESCE(a.documento, '') AS doc, '' AS anexo, " &
             "CASE WHEN a.codigo_moneda = '02' THEN a.importe * a.tipo_cambio ELSE a.importe END AS importe_soles, " &
             "CASE WHEN a.codigo_moneda = '02' THEN a.importe ELSE a.importe / NULLIF(a.tipo_cambio, 0) END AS importe_dolares " &
             "FROM compensacion_detalle a INNER JOIN compensacion c ON c.idcompensacion = a.idcompensacion LEFT JOIN plan_contable pc ON pc.cuenta = a.cuenta AND pc.anio = EXTRACT(YEAR FROM c.fecha) " &
             "LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento WHERE a.idcompensacion = @id ORDER BY a.item",
-            "@id", CInt(Val(If(IdCompensacion, 0))))
+            "@id", CInt(Val(If(IdCompensacion, 0)))))
     End Function
 
     ''' <summary>Moves the compensation, its payments and its voucher to another date.</summary>
