@@ -17,7 +17,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.m_sucursales (
     sucursal varchar(150), abreviado varchar(50), nombre_tienda varchar(150), direccion1 varchar(250), direccion2 varchar(250), giro_rubro varchar(100),
     telefono varchar(50), idempresa int, idalmacen int, idalmacen_consignacion int, idalmacen_merma int, idcanal int, idlista int, idprecio int,
     centro_costo varchar(20), codigo_marca int, idtipo_sucursal int, tipo_sucursal int, codigo_punto_emision int, codigo_anexo varchar(20),
-    puerto_ticketera varchar(50), tipo_negocio varchar(50), flag_filtro_marca varchar(1) DEFAULT 'N', flag_factura_electronica varchar(1) DEFAULT 'S',
+    puerto_ticketera varchar(50), tipo_negocio varchar(50), flag_filtro_marca varchar(1) DEFAULT 'N', flag_factura_electronica varchar(1) DEFAULT '0',
     flag_matricial varchar(1) DEFAULT 'N', flag_doc_asincrono varchar(1) DEFAULT 'N', flag_consignacion varchar(1) DEFAULT 'N',
     metros_cuadrados numeric(18,2) DEFAULT 0, fecha_inicio timestamp, longitud_x numeric(18,8) DEFAULT 0, latitud_y numeric(18,8) DEFAULT 0,
     codigo_estado varchar(2) DEFAULT '01', idauditoria int DEFAULT 0);
@@ -142,7 +142,7 @@ INSERT INTO mb_demo.estado (codigo_estado, estado, abreviado, id_color) VALUES
     ('01', 'ACTIVO', 'ACT', -1), ('02', 'INACTIVO', 'INA', -2894893), ('03', 'PENDIENTE', 'PEN', -256), ('04', 'EN PROCESO', 'PRO', -32944),
     ('05', 'ANULADO', 'ANU', -38294), ('06', 'PAGADO', 'PAG', -7278960), ('09', 'EMITIDO', 'EMI', -657956), ('10', 'CERRADO', 'CER', -5658199),
     ('15', 'COMPLETO', 'COM', -6632142), ('23', 'POR APROBAR', 'XAP', -1596), ('24', 'ENVIADO A SEDE', 'ENS', -4144960), ('25', 'APROBADO', 'APR', -5374161), ('26', 'CREADO', 'CRE', -1),
-    ('29', 'ATENDIDO PARCIAL', 'ATP', -10496), ('31', 'ATENDIDO Y ENVIADO', 'ATE', -3318692), ('32', 'ENVIADO PARCIAL', 'ENP', -1120086),
+    ('13', 'POR COBRAR', 'XCO', -256), ('29', 'POR APROBAR', 'PXA', -10496), ('31', 'ATENDIDO Y ENVIADO', 'ATE', -3318692), ('32', 'ENVIADO PARCIAL', 'ENP', -1120086),
     ('33', 'ENVIADO ATENDIDO', 'ENA', -7357297), ('43', 'DEPOSITADO', 'DEP', -5383962);
 
 INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, dh, codigo_tributario, flag_venta, flag_compra, flag_almacen, flag_serie, flag_notacredito,
@@ -206,12 +206,12 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (2, 'idpersona', 'persona', 'Trabajadores', 'SELECT * FROM busqueda_persona a'),
     (3, 'idpersona', 'persona', 'Clientes', 'SELECT * FROM busqueda_persona a WHERE a.tipo_persona = 1'),
     (8, 'area_trabajo', 'descripcion', 'Areas de trabajo', 'SELECT a.area_trabajo, a.descripcion FROM m_area_trabajo a WHERE a.codigo_estado = ''01'''),
-    (12, 'idproyecto', 'proyecto', 'Proyectos', 'SELECT a.idproyecto, a.proyecto, a.proyecto AS descripcion, a.centro_costo, a.responsable_proyecto, a.fecha_inicio, a.aprueba_programacion_pagos, a.entrega_programacion_pagos, a.recibe_programacion_pagos FROM proyecto a WHERE a.codigo_estado = ''01'''),
+    (12, 'idproyecto', 'proyecto', 'Proyectos', 'SELECT a.idproyecto, a.proyecto, a.proyecto AS descripcion, a.direccion, a.centro_costo, a.responsable_proyecto, a.fecha_inicio, a.aprueba_programacion_pagos, a.entrega_programacion_pagos, a.recibe_programacion_pagos FROM proyecto a WHERE a.codigo_estado = ''01'''),
     (14, 'codigo_documento', 'documento', 'Documentos', 'SELECT a.* FROM documento a WHERE a.codigo_estado = ''01'''),
     (23, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
-    (27, 'idalmacen', 'almacen', 'Almacenes', 'SELECT a.idalmacen, a.almacen, a.codigo_almacen, a.abreviado, a.idsucursal, a.direccion AS "Dirección", a.flag_ajuste, a.flag_transito, a.flag_cd, a.flag_suministro, a.flag_tela FROM almacen a WHERE a.codigo_estado = ''01'''),
+    (27, 'idalmacen', 'almacen', 'Almacenes', 'SELECT a.idalmacen, a.almacen, a.codigo_almacen, a.abreviado, a.idsucursal, a.direccion AS "Dirección", a.flag_ajuste, a.flag_transito, a.flag_remoto, a.flag_cd, a.flag_suministro, a.flag_tela FROM almacen a WHERE a.codigo_estado = ''01'''),
     (36, 'codigo_moneda', 'moneda', 'Monedas', 'SELECT a.codigo_moneda, a.moneda, a.abreviado FROM moneda a WHERE a.codigo_estado = ''01'''),
-    (38, 'codigo_usuario', 'nombre', 'Usuarios', 'SELECT a.codigo_usuario, a.nombre, a.cargo FROM usuario a WHERE a.codigo_estado = ''01'''),
+    (38, 'codigo_usuario', 'nombre', 'Usuarios', 'SELECT a.codigo_usuario, a.nombre, a.nombre AS persona, a.cargo FROM usuario a WHERE a.codigo_estado = ''01'''),
     (40, 'idsucursal', 'sucursal', 'Sucursales', 'SELECT a.idsucursal, a.sucursal, a.idempresa FROM m_sucursales a WHERE a.codigo_estado = ''01'''),
     (53, 'idprecio', 'descripcion', 'Tipos de precio', 'SELECT a.idprecio, a.descripcion, a.identificador FROM tipo_precio a WHERE a.codigo_estado = ''01'''),
     (55, 'idlista', 'lista', 'Listas de precios', 'SELECT a.idlista, a.lista, a.abreviado, a.codigo_moneda, a.flag_maestro, a.flag_puntoventa FROM lista_precio a WHERE a.codigo_estado = ''01'''),

@@ -156,6 +156,7 @@ Public Class Kardex_BL
             If BE_Req IsNot Nothing AndAlso BE_Req.IdRequerimiento > 0 Then Requerimiento_Kardex_BL.Atender(l, BE_Req.IdRequerimiento, BE)
             For Each o In If(BE.Detalles, New List(Of Kardex_BE.DetalleBE)).Where(Function(d) d.IdOrden > 0).Select(Function(d) d.IdOrden).Distinct()
                 l.Ejecutar(AtencionOC, "@o", o)
+                l.Ejecutar(OrdenAtendida, "@o", o)
             Next
             If BEVou IsNot Nothing Then l.Ejecutar("UPDATE kardex SET flag_voucher = 'S' WHERE idkardex = @k", "@k", BE.IdKardex)
             l.Confirmar()
@@ -296,11 +297,11 @@ Public Class Kardex_BL
         Return Datos.Ejecutar("UPDATE kardex SET flag_impreso = 'S' WHERE idkardex = @k", "@k", Id(IdKardex)) > 0
     End Function
 
-    ''' <summary>Stock of each product in the warehouse: R (real, all documents) or D (available: less the active separations).</summary>
+    ''' <summary>Stock of each product in the warehouse (stock, and cantidad as its callers read it): R (real, all documents) or D (available: less the active separations).</summary>
     Public Function StockActual(Optional ByVal TipoStock As Object = "R", Optional ByVal IdAlmacen As Object = 0) As DataTable
-        Return Datos.Tabla("SELECT d.codigo_producto, k.idalmacen, " & Stock & " - CASE WHEN @t = 'D' THEN COALESCE((SELECT SUM(s.cantidad) FROM separacion_stock_detalle s " &
+        Return Datos.Tabla("SELECT x.*, x.stock AS cantidad FROM (SELECT d.codigo_producto, k.idalmacen, " & Stock & " - CASE WHEN @t = 'D' THEN COALESCE((SELECT SUM(s.cantidad) FROM separacion_stock_detalle s " &
             "JOIN separacion_stock c ON c.idseparacion = s.idseparacion WHERE c.codigo_estado = '01' AND s.codigo_producto = d.codigo_producto AND c.idalmacen = k.idalmacen), 0) ELSE 0 END AS stock " &
-            Movs & " AND (@a = 0 OR k.idalmacen = @a) GROUP BY d.codigo_producto, k.idalmacen", "@t", CStr(If(TipoStock, "R")), "@a", Id(IdAlmacen))
+            Movs & " AND (@a = 0 OR k.idalmacen = @a) GROUP BY d.codigo_producto, k.idalmacen) x", "@t", CStr(If(TipoStock, "R")), "@a", Id(IdAlmacen))
     End Function
 
     Public Shared Function buscarStock(ByVal Codigo_Producto As Object, ByVal IdAlmacen As Object) As Decimal
@@ -358,8 +359,14 @@ Public Class Kardex_BL
 
     ''' <summary>Marks the lines of the purchase order's entries as served: each order line's cantidad_atendida is the quantity received.</summary>
     Public Shared Function actualizaAtencionOC(ByVal IdOrden As Object) As Boolean
-        Return Datos.Ejecutar(AtencionOC, "@o", Id(IdOrden)) >= 0
+        Dim r = Datos.Ejecutar(AtencionOC, "@o", Id(IdOrden)) >= 0
+        Datos.Ejecutar(OrdenAtendida, "@o", Id(IdOrden))
+        Return r
     End Function
+
+    ''' <summary>An order whose every line is received is attended (10), as the history of Entrada desde OC lists it.</summary>
+    Private Const OrdenAtendida As String = "UPDATE compras_orden_cabecera SET codigo_estado = '10' WHERE idorden = @o AND codigo_estado NOT IN ('05', '10') " &
+        "AND NOT EXISTS (SELECT 1 FROM compras_orden_detalle x WHERE x.idorden = @o AND x.cantidad_atendida < x.cantidad)"
 
     Private Const AtencionOC As String = "UPDATE compras_orden_detalle SET cantidad_atendida = COALESCE((SELECT SUM(d.cantidad) " & Movs & " AND k.tipo_movimiento = 'E' " &
             "AND d.idorden = compras_orden_detalle.idorden AND d.codigo_producto = compras_orden_detalle.codigo_producto), 0) WHERE idorden = @o"
