@@ -117,6 +117,8 @@ Public Class Principal
                 pantalla.Nuevo = True
             Case "Usuario_Edit"
                 pantalla.IDRegistro = Nothing
+            Case "Man_Producto"
+                pantalla.ManProductos = True
             Case "CriteriosExteriorAdd"
                 pantalla.filtro = "1 = 1"
             Case "Man_Centro_Costo_Contable_Edit"

@@ -75,10 +75,15 @@ Public Class Producto_BL
         Dim items = String.Join(", ", Array.ConvertAll({"SUBCATEGORIA", "MATERIAL", "VIGENCIA"}, Function(c) "(SELECT MAX(i.item) FROM producto_caracteristica x JOIN caracteristica_item i " &
             "ON i.iditem = x.iditem JOIN caracteristica k ON k.idcaracteristica = x.idcaracteristica WHERE x.codigo_producto = a.codigo_producto AND k.identificador = '" & c & "') AS " & c.ToLower()))
         sql = sql.Replace(" FROM producto a ", ", (SELECT f.usuario_comprador FROM familia_categoria f WHERE f.idcategoria = a.codigo_categoria) AS comprador, " & items & " FROM producto a ")
-        If Val(If(Codigo_Marca, 0)) <> 0 Then sql &= " AND a.codigo_marca = @mar"
+        ' one brand, or the brands checked in Man_Producto (their codes as an array)
+        Dim marcas = Array.FindAll(If(TryCast(Codigo_Marca, String()), {CStr(If(Codigo_Marca, ""))}), Function(m) Val(m) <> 0)
+        Dim p As New List(Of Object)(Parametros(Filtro, "@cat", CInt(Val(If(Codigo_Categoria, 0))), "@lin", CInt(Val(If(Codigo_Linea, 0))), "@item", CInt(Val(If(IdItem, 0)))))
+        For i = 0 To marcas.Length - 1
+            p.AddRange({"@mar" & i, CInt(Val(marcas(i)))})
+        Next
+        If marcas.Length > 0 Then sql &= " AND a.codigo_marca IN (" & String.Join(", ", Enumerable.Range(0, marcas.Length).Select(Function(i) "@mar" & i)) & ")"
         If CStr(If(IdItem, "")) <> "" AndAlso Val(IdItem) <> 0 Then sql &= " AND a.codigo_producto IN (SELECT x.codigo_producto FROM producto_caracteristica x WHERE x.iditem = @item)"
-        Return Datos.Tabla(sql & " ORDER BY a.producto", Parametros(Filtro, "@cat", CInt(Val(If(Codigo_Categoria, 0))), "@lin", CInt(Val(If(Codigo_Linea, 0))),
-                                                                    "@mar", CInt(Val(If(Codigo_Marca, 0))), "@item", CInt(Val(If(IdItem, 0)))))
+        Return Datos.Tabla(sql & " ORDER BY a.producto", p.ToArray())
     End Function
 
     ''' <summary>The products to pick for a movement or an order: of the supplier (its purchase codes or agreements; 0 any), with their stock in the
@@ -283,7 +288,7 @@ Public Class Producto_BL
         If BE.Caracteristicas IsNot Nothing Then
             l.Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", c, BE.Codigo_Producto)
             For Each x In BE.Caracteristicas
-                l.Ejecutar("INSERT INTO producto_caracteristica (codigo_producto, idcaracteristica, iditem) VALUES (@c, @Idcaracterisca, CAST(@Iditem AS int))", Datos.DeBE(x, c, BE.Codigo_Producto))
+                l.Ejecutar("INSERT INTO producto_caracteristica (codigo_producto, idcaracteristica, iditem) VALUES (@c, COALESCE(NULLIF(@Idcaracterisca, 0), (SELECT i.idcaracteristica FROM caracteristica_item i WHERE i.iditem = CAST(@Iditem AS int))), CAST(@Iditem AS int))", Datos.DeBE(x, c, BE.Codigo_Producto))
             Next
         End If
         If BE.Receta IsNot Nothing Then
