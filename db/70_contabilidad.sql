@@ -178,6 +178,8 @@ INSERT INTO mb_demo.libro_contable (codigo_libro, descripcion, abreviado, flag_c
     ('LI', 'LIQUIDACIONES', 'LIQUID', 'N', 'N'), ('HO', 'HONORARIOS', 'HONOR', 'S', 'N'), ('AL', 'ALMACEN', 'ALMACEN', 'N', 'N'),
     ('DI', 'DIARIO', 'DIARIO', 'N', 'N') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.libro_contable_detalle (codigo_libro, concepto) VALUES ('IN', 'COBRANZA EN TIENDAS'), ('VE', 'VENTAS EN TIENDAS'), ('VE', 'REGISTRO DE VENTAS') ON CONFLICT DO NOTHING;
+-- State 14 (por pagar) colours the payables that the document pickers (Registrado, Tran_Registrado) list, as 13 (por cobrar) the receivables.
+INSERT INTO mb_demo.estado (codigo_estado, estado, abreviado, id_color) VALUES ('14', 'POR PAGAR', 'XPA', -256) ON CONFLICT DO NOTHING;
 
 INSERT INTO mb_demo.plan_contable (idplancontable, anio, cuenta, descripcion, flag_ultimonivel, cc_obligatorio, auxiliar_obligatorio, documento_obligatorio, codigo_moneda)
     SELECT y - 2019, y, c.cuenta, c.descripcion, c.ult, c.cc, c.aux, c.doc, c.mon FROM generate_series(2020, 2030) AS y CROSS JOIN (VALUES
