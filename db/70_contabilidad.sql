@@ -113,7 +113,9 @@ CREATE TABLE IF NOT EXISTS mb_demo.provision (
     detraccion_soles numeric(18,2) DEFAULT 0, detraccion_dolares numeric(18,2) DEFAULT 0, flag_fondo_garantia varchar(1) DEFAULT 'N',
     fondo_garantia_soles numeric(18,2) DEFAULT 0, fondo_garantia_dolares numeric(18,2) DEFAULT 0, anio_contable int DEFAULT 0, mes_contable int DEFAULT 0, libro_contable varchar(3), idproyecto int DEFAULT 0, codigo_recepcion int DEFAULT 0,
     flag_retencion varchar(1) DEFAULT 'N', flag_por_aprobar varchar(1) DEFAULT 'N', flag_bloqueo_pago varchar(1) DEFAULT 'N', a_pagar varchar(1) DEFAULT 'N', a_cobrar varchar(1) DEFAULT 'N',
-    idvoucher int DEFAULT 0, codigo_estado varchar(2) DEFAULT '01', idauditoria int DEFAULT 0);
+    idvoucher int DEFAULT 0, codigo_estado varchar(2) DEFAULT '01', idauditoria int DEFAULT 0,
+    -- The document pickers of compensations, bills and settlements leave out annulled and settled provisions.
+    anulado varchar(1) GENERATED ALWAYS AS (CASE WHEN codigo_estado = '05' THEN 'S' ELSE 'N' END) STORED, cancelado varchar(1) DEFAULT 'N');
 CREATE TABLE IF NOT EXISTS mb_demo.provision_detalle (
     idprovision int NOT NULL, secuencia int NOT NULL, cuenta varchar(20), dh varchar(1), glosa varchar(500), cantidad numeric(18,4) DEFAULT 0, importe_soles numeric(18,2) DEFAULT 0,
     importe_dolares numeric(18,2) DEFAULT 0, centro_costo varchar(20), partida varchar(20), codigo_concepto int DEFAULT 0, codigo_documento varchar(3), documento varchar(30),
