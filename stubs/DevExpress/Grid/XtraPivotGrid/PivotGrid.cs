@@ -271,8 +271,11 @@ namespace DevExpress.XtraPivotGrid
         IList list;
         PropertyDescriptorCollection properties;
         readonly DataGridView table;
-        // the field headers by area; a click on one offers the areas to move it to, as dragging it does in the real control
-        readonly FlowLayoutPanel headers = new FlowLayoutPanel { Dock = DockStyle.Top, AutoSize = true, AutoSizeMode = AutoSizeMode.GrowAndShrink };
+        // the field headers by area, the filter area last, in at most two rows that scroll; a click on one offers the areas
+        // to move it to, as dragging it does in the real control
+        readonly FlowLayoutPanel headers = new FlowLayoutPanel { Dock = DockStyle.Top, AutoScroll = true, Height = HeadersHeight,
+            Padding = new Padding(0, 0, SystemInformation.VerticalScrollBarWidth, 0) }; // rows wrap clear of the scroll bar
+        const int HeadersHeight = 62;
         readonly ContextMenuStrip areaMenu = new ContextMenuStrip();
         static readonly string[] AreaNames = { "Filas:", "Columnas:", "Filtro:", "Datos:" };
         // one summary row: its group key values and the source row positions it gathers
@@ -479,7 +482,7 @@ namespace DevExpress.XtraPivotGrid
         {
             headers.SuspendLayout();
             while (headers.Controls.Count > 0) headers.Controls[0].Dispose();
-            foreach (var area in new[] { PivotArea.FilterArea, PivotArea.DataArea, PivotArea.ColumnArea, PivotArea.RowArea })
+            foreach (var area in new[] { PivotArea.RowArea, PivotArea.ColumnArea, PivotArea.DataArea, PivotArea.FilterArea })
             {
                 headers.Controls.Add(new Label { Text = AreaNames[(int)area], AutoSize = true, Margin = new Padding(6, 8, 0, 0) });
                 foreach (var f in Fields.Where(x => x.Visible && x.Area == area).OrderBy(x => x.AreaIndex))
@@ -490,6 +493,7 @@ namespace DevExpress.XtraPivotGrid
                 }
             }
             headers.ResumeLayout();
+            headers.Height = Math.Min(HeadersHeight, headers.Controls.Cast<Control>().Max(c => c.Bottom + c.Margin.Bottom) + headers.Padding.Bottom);
         }
 
         void ShowAreaMenu(Control header, PivotGridField f)
