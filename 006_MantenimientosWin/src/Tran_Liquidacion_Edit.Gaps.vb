@@ -178,7 +178,7 @@ Partial Public Class Tran_Liquidacion_Edit
                     row("codigo_moneda") = cbMoneda.EditValue
                     row("centro_costo") = frm.BE.Centro_Costo
                     row("dh") = frm.BE.DH
-                    row("importe") = frm.BE.Importe
+                    row("importe") = frm.BE.Importe * If(frm.BE.DH = "H", -1, 1)
                     row("no_registrado") = "S"
                     row("tipo_cambio_original") = txtTipoCambio.EditValue
                     row("adelanto") = frm.BE.Adelanto
@@ -188,15 +188,15 @@ Partial Public Class Tran_Liquidacion_Edit
                     ' local and 28.57 dollars. Unless the currency is "02", a non-zero tipo_cambio
                     ' is needed.
                     If row("codigo_moneda") = "01" Then
-                        row("importe_soles") = row("importe")
+                        row("importe_soles") = Math.Abs(row("importe"))
                     Else
-                        row("importe_soles") = row("importe") * row("tipo_cambio")
+                        row("importe_soles") = Math.Abs(row("importe")) * row("tipo_cambio")
                     End If
 
                     If row("codigo_moneda") = "02" Then
-                        row("importe_dolares") = row("importe")
+                        row("importe_dolares") = Math.Abs(row("importe"))
                     Else
-                        row("importe_dolares") = row("importe") / row("tipo_cambio")
+                        row("importe_dolares") = Math.Abs(row("importe")) / row("tipo_cambio")
                     End If
 
                     ' Account takes precedence over budget item, which takes precedence over
@@ -243,22 +243,22 @@ Partial Public Class Tran_Liquidacion_Edit
                 row("codigo_moneda") = cbMoneda.EditValue
                 row("centro_costo") = frm.BE.Centro_Costo
                 row("dh") = frm.BE.DH
-                row("importe") = frm.BE.Importe
+                row("importe") = frm.BE.Importe * If(frm.BE.DH = "H", -1, 1)
                 row("no_registrado") = "S"
                 row("tipo_cambio_original") = txtTipoCambio.EditValue
                 row("adelanto") = frm.BE.Adelanto
 
 
                 If row("codigo_moneda") = "01" Then
-                    row("importe_soles") = row("importe")
+                    row("importe_soles") = Math.Abs(row("importe"))
                 Else
-                    row("importe_soles") = row("importe") * row("tipo_cambio")
+                    row("importe_soles") = Math.Abs(row("importe")) * row("tipo_cambio")
                 End If
 
                 If row("codigo_moneda") = "02" Then
-                    row("importe_dolares") = row("importe")
+                    row("importe_dolares") = Math.Abs(row("importe"))
                 Else
-                    row("importe_dolares") = row("importe") / row("tipo_cambio")
+                    row("importe_dolares") = Math.Abs(row("importe")) / row("tipo_cambio")
                 End If
 
                 row("codigo") = IIf(frm.BE.Cuenta <> "", frm.BE.Cuenta, IIf(frm.BE.Partida <> "", frm.BE.Partida, frm.BE.Codigo_Concepto))

@@ -7,9 +7,12 @@ Public Class Documento_BL
         "flag_igv, autogenera, flag_coa, flag_os, flag_pos, flag_cotizacion, flag_percepcion, flag_honorarios, flag_compra, flag_gasto, flag_retencion, " &
         "flag_pagoadelantado, flag_letraxcobrar, flag_opago, flag_fact_electronica, flag_requerimiento, flag_oc"
 
+    ''' <summary>The columns as they are read: a document's comment is never null.</summary>
+    Private Shared ReadOnly Lectura As String = Columnas.Replace(" comentario,", " COALESCE(comentario, '') AS comentario,")
+
     ''' <summary>Document types with every column; Filtro is given SQL (e.g. "flag_venta='S'").</summary>
     Public Shared Function Listar_Todos(ByVal Filtro As String) As DataTable
-        Dim dt = Datos.Tabla("SELECT " & Columnas & " FROM documento WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY codigo_documento")
+        Dim dt = Datos.Tabla("SELECT " & Lectura & " FROM documento WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY codigo_documento")
         dt.Columns.Add("id_color", GetType(Integer))
         For Each r As DataRow In dt.Rows
             Dim e = If(General.TB_Estados Is Nothing, Nothing, General.TB_Estados.Select("codigo_estado='" & CStr(r("codigo_estado")) & "'"))
@@ -20,7 +23,7 @@ Public Class Documento_BL
     End Function
 
     Public Shared Function Obtener(ByVal Codigo_Documento As String) As Documento_BE
-        Return Datos.Obtener(Of Documento_BE)("SELECT " & Columnas & " FROM documento WHERE codigo_documento = @c", "@c", Codigo_Documento)
+        Return Datos.Obtener(Of Documento_BE)("SELECT " & Lectura & " FROM documento WHERE codigo_documento = @c", "@c", Codigo_Documento)
     End Function
 
     ''' <summary>The document type as the point of sale reads it (same table, same database).</summary>

@@ -10,7 +10,7 @@ Public Class PantallasComprasInventarioTests
         Entorno.Iniciar()
     End Sub
 
-    ''' <summary>A new order (Tran_Orden_Compra > Nuevo) holds the day's dollar rate that Validar_Cabecera asks for.</summary>
+    ''' <summary>A new order (Tran_Orden_Compra > Nuevo) holds the day's dollar rate that Validar_Cabecera asks for, and the period's withholding rate.</summary>
     <Fact>
     Public Sub OrdenNuevaTomaElTipoDeCambioDelDia()
         Using pantalla As New Tran_Orden_Compra_Edit
@@ -19,6 +19,8 @@ Public Class PantallasComprasInventarioTests
             Dim BE = CType(GetType(Tran_Orden_Compra_Edit).GetField("BE", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), Compra_Orden_BE)
             Assert.NotEqual(0D, BE.Tipo_Cambio)
             Assert.Equal(Tipo_Cambio_BL.Obtener_TC_Venta("02", Today), BE.Tipo_Cambio)
+            ' The withholding rate of the period, which the order saves as a number.
+            Assert.Equal(Parametro_BL.Obtener_Variable(Now.Year, Now.Month, "tasa_retencion_igv"), CDec(Ctl(pantalla, "txtPorcRetencion").EditValue))
         End Using
     End Sub
 
@@ -29,7 +31,7 @@ Public Class PantallasComprasInventarioTests
         Dim producto = "E" & Now.Ticks
         Dim orden As New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
             .Detalles = New List(Of Compra_Orden_BE.DetalleBE) From {New Compra_Orden_BE.DetalleBE With {.Codigo_Producto = producto, .Cantidad = 10, .Cantidad_Atendida = 4,
-                .Precio_Unitario = 3, .Precio_Total = 30, .Codigo_UniMed = "UND", .idalmacen = 1}}}
+                .Precio_Unitario = 3, .Precio_Total = 30, .Codigo_UniMed = "01", .idalmacen = 1}}}
         Dim id = Compra_Orden_BL.Nuevo(orden, Nothing, Nothing)
         Using pantalla As New ParteEdit
             pantalla.IdRegistro = 0

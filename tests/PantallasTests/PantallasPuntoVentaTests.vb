@@ -146,4 +146,54 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>The sale's stock movement (VentaRapidaRetail.Grabar_Kardex) is the one the register's settings name, and it is an exit.</summary>
+    <Fact>
+    Public Sub Venta_saca_del_stock_con_el_movimiento_de_la_configuracion()
+        Dim kardex As New Kardex_BE With {.IdAlmacen = 1, .Fecha = Today, .Codigo_Documento = "PS", .Codigo_Moneda = "01", .Glosa = "SALIDA POR VENTA ",
+            .IdMovimiento = CInt(System.Configuration.ConfigurationManager.AppSettings("mov_sal_venta_pos")),
+            .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Secuencia = 1, .Fecha = Today, .Codigo_Producto = Venta.Producto, .Cantidad = 1, .flag_consignacion = ""}}}
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), kardex, Nothing)
+        Assert.Equal("S", Ejecutar("SELECT tipo_movimiento FROM kardex WHERE idtransaccion = @id", "@id", id))
+    End Sub
+
+    ''' <summary>A currency exchange at the register (CambioDineroEdit new, as the closing and the menu open it): soles out, dollars in at the
+    ''' rate of the settings.</summary>
+    <Fact>
+    Public Sub Cambio_de_dinero_guarda_las_monedas_y_el_importe_cambiado()
+        Dim glosa = "CAMBIO " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using pantalla As New CambioDineroEdit
+            pantalla.Id_Registro = 0
+            pantalla.Show()
+            Application.DoEvents()
+            Ctl(pantalla, "txtGlosa").EditValue = glosa
+            Ctl(pantalla, "txtImporte").EditValue = 75D
+            Ctl(pantalla, "btnGrabar").PerformClick()
+        End Using
+        Assert.Equal("01-02", CStr(Ejecutar("SELECT moneda_origen || '-' || moneda_cambio FROM cambio_dinero_caja WHERE glosa = @g", "@g", glosa)))
+        Assert.Equal(20D, CDec(Ejecutar("SELECT importe_cambio FROM cambio_dinero_caja WHERE glosa = @g", "@g", glosa)))
+    End Sub
+
+    ''' <summary>A new loan of assets (Comodato > Nuevo) is saved with its document, customer and seller picked in the header's finders.</summary>
+    <Fact>
+    Public Sub Comodato_nuevo_se_graba_con_su_cabecera()
+        Dim antes = CInt(Ejecutar("SELECT COALESCE(MAX(idcomodato), 0) FROM comodato"))
+        Using pantalla As New ComodatoEdit
+            pantalla.Show()
+            Ctl(pantalla, "busDocumento").Codigo = "033"
+            Ctl(pantalla, "cboClientes").Codigo = "15"
+            Ctl(pantalla, "cboVendedor").Codigo = "1"
+            Assert.Equal("20601234565", CStr(Ctl(pantalla, "txtRuc").EditValue))
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                           f.Aceptar(True)
+                                       Next
+                                   End Sub
+                t.Start()
+                Ctl(pantalla, "btnGuardar").PerformClick()
+            End Using
+        End Using
+        Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM comodato WHERE idcomodato > @a AND idpersona = 15 AND idvendedor = 1 AND codigo_documento = '033'", "@a", antes)))
+    End Sub
+
 End Class
