@@ -78,8 +78,13 @@ namespace DevExpress.XtraBars.Docking
             get => visibility;
             set
             {
+                var was = visibility;
                 visibility = value;
-                if (Parent is AutoHideContainer c) { c.Visible = value != DockVisibility.Hidden; c.Slide(value == DockVisibility.Visible); }
+                if (Parent is AutoHideContainer c)
+                {
+                    if (value == DockVisibility.Hidden || was == DockVisibility.Hidden) c.Visible = value != DockVisibility.Hidden;
+                    c.Slide(value == DockVisibility.Visible);
+                }
                 else Visible = value != DockVisibility.Hidden;
             }
         }

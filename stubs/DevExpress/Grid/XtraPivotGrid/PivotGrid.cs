@@ -273,9 +273,8 @@ namespace DevExpress.XtraPivotGrid
         readonly DataGridView table;
         // the field headers by area, the filter area last, in at most two rows that scroll; a click on one offers the areas
         // to move it to, as dragging it does in the real control
-        readonly FlowLayoutPanel headers = new FlowLayoutPanel { Dock = DockStyle.Top, AutoScroll = true, Height = HeadersHeight,
+        readonly FlowLayoutPanel headers = new FlowLayoutPanel { Dock = DockStyle.Top, AutoScroll = true,
             Padding = new Padding(0, 0, SystemInformation.VerticalScrollBarWidth, 0) }; // rows wrap clear of the scroll bar
-        const int HeadersHeight = 62;
         readonly ContextMenuStrip areaMenu = new ContextMenuStrip();
         static readonly string[] AreaNames = { "Filas:", "Columnas:", "Filtro:", "Datos:" };
         // one summary row: its group key values and the source row positions it gathers
@@ -493,8 +492,18 @@ namespace DevExpress.XtraPivotGrid
                 }
             }
             headers.ResumeLayout();
-            headers.Height = Math.Min(HeadersHeight, headers.Controls.Cast<Control>().Max(c => c.Bottom + c.Margin.Bottom) + headers.Padding.Bottom);
+            FitHeaders();
         }
+
+        /// <summary>The headers' band takes their rows, two at most (also after the form scales it).</summary>
+        void FitHeaders()
+        {
+            if (headers.Controls.Count == 0) return;
+            int row = headers.Controls.OfType<Button>().Select(b => b.Height + b.Margin.Vertical).DefaultIfEmpty(0).Max();
+            headers.Height = Math.Min(2 * row, headers.Controls.Cast<Control>().Max(c => c.Bottom + c.Margin.Bottom));
+        }
+
+        protected override void OnLayout(LayoutEventArgs e) { FitHeaders(); base.OnLayout(e); }
 
         void ShowAreaMenu(Control header, PivotGridField f)
         {
