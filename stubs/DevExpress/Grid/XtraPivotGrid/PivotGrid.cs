@@ -271,8 +271,10 @@ namespace DevExpress.XtraPivotGrid
         IList list;
         PropertyDescriptorCollection properties;
         readonly DataGridView table;
-        // the field headers by area; a click on one offers the areas to move it to, as dragging it does in the real control
-        readonly FlowLayoutPanel headers = new FlowLayoutPanel { Dock = DockStyle.Top, AutoSize = true, AutoSizeMode = AutoSizeMode.GrowAndShrink };
+        // the field headers by area, the filter area last, in at most two rows that scroll; a click on one offers the areas
+        // to move it to, as dragging it does in the real control
+        readonly FlowLayoutPanel headers = new FlowLayoutPanel { Dock = DockStyle.Top, AutoScroll = true,
+            Padding = new Padding(0, 0, SystemInformation.VerticalScrollBarWidth, 0) }; // rows wrap clear of the scroll bar
         readonly ContextMenuStrip areaMenu = new ContextMenuStrip();
         static readonly string[] AreaNames = { "Filas:", "Columnas:", "Filtro:", "Datos:" };
         // one summary row: its group key values and the source row positions it gathers
@@ -479,7 +481,7 @@ namespace DevExpress.XtraPivotGrid
         {
             headers.SuspendLayout();
             while (headers.Controls.Count > 0) headers.Controls[0].Dispose();
-            foreach (var area in new[] { PivotArea.FilterArea, PivotArea.DataArea, PivotArea.ColumnArea, PivotArea.RowArea })
+            foreach (var area in new[] { PivotArea.RowArea, PivotArea.ColumnArea, PivotArea.DataArea, PivotArea.FilterArea })
             {
                 headers.Controls.Add(new Label { Text = AreaNames[(int)area], AutoSize = true, Margin = new Padding(6, 8, 0, 0) });
                 foreach (var f in Fields.Where(x => x.Visible && x.Area == area).OrderBy(x => x.AreaIndex))
@@ -490,7 +492,18 @@ namespace DevExpress.XtraPivotGrid
                 }
             }
             headers.ResumeLayout();
+            FitHeaders();
         }
+
+        /// <summary>The headers' band takes their rows, two at most (also after the form scales it).</summary>
+        void FitHeaders()
+        {
+            if (headers.Controls.Count == 0) return;
+            int row = headers.Controls.OfType<Button>().Select(b => b.Height + b.Margin.Vertical).DefaultIfEmpty(0).Max();
+            headers.Height = Math.Min(2 * row, headers.Controls.Cast<Control>().Max(c => c.Bottom + c.Margin.Bottom));
+        }
+
+        protected override void OnLayout(LayoutEventArgs e) { FitHeaders(); base.OnLayout(e); }
 
         void ShowAreaMenu(Control header, PivotGridField f)
         {
