@@ -8,6 +8,7 @@ Partial Public Class Man_Producto_Edit
         Dim lista As New List(Of Producto_BE.CaracteristicasBE)
         For Each fila As DataRow In TBCaracteristicas.Rows
             Dim c As New Producto_BE.CaracteristicasBE
+            c.Idcaracterisca = fila.Item("idcaracteristica")
             c.Iditem = fila.Item("iditem")
             lista.Add(c)
         Next

@@ -263,7 +263,8 @@ Public Class Producto_BL
                        Datos.DeBE(BE, p))
         Else
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "MODIFICACION")
-            l.Ejecutar("UPDATE producto SET " & String.Join(", ", Array.ConvertAll(cols.Split(","c), Function(k) k.Trim() & " = @" & k.Trim())) & ", idauditoria = @IdAuditoria " &
+            ' the sequence is the one its code was made with at creation (the edit screens hold it only for a new product)
+            l.Ejecutar("UPDATE producto SET " & String.Join(", ", Array.ConvertAll(cols.Replace(", secuencia_producto", "").Split(","c), Function(k) k.Trim() & " = @" & k.Trim())) & ", idauditoria = @IdAuditoria " &
                        "WHERE codigo_producto = @Codigo_Producto", Datos.DeBE(BE, p))
         End If
         l.Ejecutar(Nombres, "@Codigo_Producto", BE.Codigo_Producto)

@@ -1,0 +1,55 @@
+Imports Mantenimientos.Win
+
+''' <summary>Product maintenance (Inventarios > Productos, issue 33): a new product and its edit through Man_Producto_Edit as
+''' Man_Producto's Nuevo and Editar open it, with the product's message to the online store's queue.</summary>
+Public Class PantallasProductoTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    <Fact>
+    Public Sub ManProductoEditGrabaElProductoYLoEnviaALaTienda()
+        Dim cod As String = Nothing
+        Try
+            Using pantalla As New Man_Producto_Edit
+                pantalla.Id_Registro = ""
+                pantalla.Show()
+                Ctl(pantalla, "txtNombreProducto").EditValue = "PRUEBA PRODUCTO"
+                Ctl(pantalla, "cbUnidadMedida").EditValue = "01"
+                Ctl(pantalla, "cbCategoria").EditValue = 1
+                Ctl(pantalla, "cbLinea").EditValue = 2
+                Ctl(pantalla, "cbSubLinea").EditValue = 1
+                Ctl(pantalla, "cbTipoProducto").EditValue = 1
+                cod = Ctl(pantalla, "txtCodigo").EditValue
+                Ctl(pantalla, "btnGrabar").PerformClick()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+            Assert.Equal("CAMISAS - PRUEBA PRODUCTO", Ejecutar("SELECT producto FROM producto WHERE codigo_producto = @c", "@c", cod))
+            Using pantalla As New Man_Producto_Edit
+                pantalla.Id_Registro = cod
+                pantalla.Show()
+                Ctl(pantalla, "txtCodBarras").EditValue = "7750000000999"
+                Ctl(pantalla, "XtratabControl1").SelectedTabPage = Ctl(pantalla, "XtraTabPage2")
+                Ctl(pantalla, "cboCaracteristicas").Codigo = "17"
+                Ctl(pantalla, "cboItemsCaracteristicas").Codigo = "2"
+                Ctl(pantalla, "btnAgregarCaracteristica").PerformClick()
+                Ctl(pantalla, "btnGrabar").PerformClick()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+            Assert.Equal("7750000000999", Ejecutar("SELECT codigo_barras FROM producto WHERE codigo_producto = @c", "@c", cod))
+            ' The edit keeps the sequence the code was made with, so the family's next product gets the next code.
+            Assert.Equal(CInt(Right(cod, 4)), CInt(Ejecutar("SELECT secuencia_producto FROM producto WHERE codigo_producto = @c", "@c", cod)))
+            Assert.Equal(2, CInt(Ejecutar("SELECT iditem FROM producto_caracteristica WHERE codigo_producto = @c AND idcaracteristica = 17", "@c", cod)))
+            ' Both saves reach the broker (estado 42); the edit's message names the characteristic of its item.
+            Dim mensajes = "SELECT COUNT(*) FROM torberio_queue.dbo.QUEUE_MQ WHERE queue LIKE 'productos_up%' AND estado = '42' AND txt LIKE @t"
+            Assert.Equal(2, CInt(Ejecutar(mensajes, "@t", "%""Codigo_Producto"":""" & cod & """%")))
+            Assert.Equal(1, CInt(Ejecutar(mensajes, "@t", "%""Idcaracterisca"":17,%""Codigo_Producto"":""" & cod & """%")))
+        Finally
+            Ejecutar("DELETE FROM torberio_queue.dbo.QUEUE_MQ WHERE queue LIKE 'productos_up%' AND txt LIKE @t", "@t", "%""Codigo_Producto"":""" & cod & """%")
+            Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", "@c", If(cod, ""))
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", If(cod, ""))
+        End Try
+    End Sub
+
+End Class
