@@ -45,7 +45,14 @@ Public Class Sucursal_BL
     End Function
 
     Public Shared Function traerAlmacenesPorSucursalMarca(ByVal Codigo_Marca As Object) As DataTable
-        Return Datos.Tabla("SELECT a.idalmacen, a.idsucursal, a.sucursal FROM m_sucursales a WHERE a.codigo_marca = @m AND a.codigo_estado = '01'", "@m", CInt(Val(If(Codigo_Marca, 0))))
+        ' the brands checked in the screens' brand list, as its text gives them ("1, 2")
+        Dim marcas = Array.ConvertAll(CStr(If(Codigo_Marca, "")).Split(","c), Function(m) CInt(Val(m)))
+        Dim p As New List(Of Object)
+        For i = 0 To marcas.Length - 1
+            p.AddRange({"@m" & i, marcas(i)})
+        Next
+        Return Datos.Tabla("SELECT a.idalmacen, a.idsucursal, a.sucursal, a.idempresa FROM m_sucursales a WHERE a.codigo_marca IN (" &
+                           String.Join(", ", Enumerable.Range(0, marcas.Length).Select(Function(i) "@m" & i)) & ") AND a.codigo_estado = '01'", p.ToArray())
     End Function
 
     Public Shared Function anula(ByVal IdSucursal As Object, ByVal IdAuditoria As Object) As Boolean

@@ -23,6 +23,13 @@ Public Class ConfiguracionTests
         Assert.Single(Sucursal_BL.Lista_CB(False).Select("idsucursal=" & idsucursal))
     End Sub
 
+    ''' <summary>The warehouses of the brands ticked in a brand list (BuscarDocumentosVentas, RPL: "2, 1"), with their company.</summary>
+    <Fact>
+    Public Sub Almacenes_de_las_marcas_marcadas_con_su_empresa()
+        Dim tb = Sucursal_BL.traerAlmacenesPorSucursalMarca("2, 1")
+        Assert.Equal(1, CInt(tb.Select("idsucursal = 1")(0)("idempresa")))
+    End Sub
+
     <Fact>
     Public Sub Serie_da_el_siguiente_numero()
         Dim BE = Documento_Serie_BL.traerSerie("003", 901, 0)
