@@ -354,7 +354,8 @@ namespace DevExpress.XtraEditors
         {
             if (Box == null) return;
             string t = "";
-            if (value != null && !(value is DBNull))
+            // A value equal to the null date (DateTime.MinValue unless set) shows empty, as an unset date does.
+            if (value != null && !(value is DBNull) && !(value is DateTime n && n == Properties.NullDate))
                 try { t = Convert.ToDateTime(value, CultureInfo.CurrentCulture).ToString(FormatString, CultureInfo.CurrentCulture); }
                 catch (FormatException) { t = Convert.ToString(value, CultureInfo.CurrentCulture); }
             if (Box.Text != t) Box.Text = t;
