@@ -1,8 +1,8 @@
 ''' <summary>Cash registers (cuenta_banco_pos): a bank account of the point of sale with its printer, series and PC.</summary>
 Public Class Cuenta_Banco_POS_BL
 
-    Private Const Columnas As String = "SELECT 0 AS indice, a.codigo_banco, a.cuenta_banco, a.codigo_banco || '-' || a.cuenta_banco AS llave, a.descripcion, a.serie_impresora, a.serie_documento, " &
-        "a.numero_actual, a.nombre_pc_caja, a.puerto_impresion, a.flag_touch_panel, a.flag_pos, a.codigo_moneda, a.idempresa, a.idsucursal, a.observacion_documentos, a.codigo_estado, " &
+    Private Const Columnas As String = "SELECT 0 AS indice, a.codigo_banco, a.cuenta_banco, a.codigo_banco || '-' || a.cuenta_banco AS llave, a.descripcion, a.serie_impresora, COALESCE(a.serie_documento, '') AS serie_documento, " &
+        "a.numero_actual, COALESCE(a.nombre_pc_caja, '') AS nombre_pc_caja, a.puerto_impresion, a.flag_touch_panel, a.flag_pos, a.codigo_moneda, a.idempresa, a.idsucursal, COALESCE(a.observacion_documentos, '') AS observacion_documentos, a.codigo_estado, " &
         "a.idauditoria FROM cuenta_banco_pos a"
 
     ''' <summary>The registers (all, or only the active ones); Filtro is given SQL over alias a.</summary>

@@ -48,6 +48,8 @@ Public Class Pedidos_BL
             Grabar(l, BE)
             l.Confirmar()
         End Using
+        ' The saved order is what the caller publishes on the orders queue (pedidos_up).
+        General.ListaDetMQ_Pedido = BE
         Return BE.IDPEDIDO > 0
     End Function
 
