@@ -19,7 +19,7 @@ Public Class Compra_Orden_BL
         "CASE WHEN a.codigo_moneda = '02' THEN a.importe_impuesto ELSE a.importe_impuesto / NULLIF(a.tipo_cambio, 0) END AS impuesto_dolares, " &
         "a.flag_aprobado, a.codigo_estado, e.estado, am.usuario, am.usuario AS idusuario, a.usuario_aprobador AS aprobador, a.usuario_aprobador_ppto, " &
         "a.flag_ppto, DATEDIFF(day, GETDATE(), a.fecha_entrega) AS dias_restantes, a.obs_atendido, a.obs_cerrado, a.obs_rechazado, " &
-        "a.flag_complementaria, a.nroordenorigen AS NroOrdenOrigen, a.flag_sin_interface, a.mes_gasto AS mes_ppto, COALESCE(a.flag_comparativo, 'N') AS flag_comparativo, a.observacion, " &
+        "a.flag_complementaria, COALESCE(a.nroordenorigen, '') AS NroOrdenOrigen, a.flag_sin_interface, a.mes_gasto AS mes_ppto, COALESCE(a.flag_comparativo, 'N') AS flag_comparativo, COALESCE(a.observacion, '') AS observacion, " &
         "a.flag_predistribuida, a.local_exterior, a.idbandeja, a.importe_total, a.importe_impuesto, a.idempresa, a.idtipo_costeo_importacion, a.porcentaje, " &
         "(SELECT MIN(al.almacen) FROM compras_orden_detalle x JOIN almacen al ON al.idalmacen = x.idalmacen WHERE x.idorden = a.idorden) AS almacen " &
         "FROM compras_orden_cabecera a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN persona p ON p.idpersona = a.idpersona " &
@@ -62,7 +62,7 @@ Public Class Compra_Orden_BL
     End Function
 
     Public Shared Function Listar_Todos_Detalles(ByVal IdOrden As Object) As DataTable
-        Return Datos.Tabla(Detalle & " WHERE b.idorden = @id ORDER BY b.secuencia", "@id", FilasCompras.Id(IdOrden))
+        Return Datos.Tabla("SELECT c.*, o.numero_orden, o.tipo_cambio FROM (" & Detalle & " WHERE b.idorden = @id) c JOIN compras_orden_cabecera o ON o.idorden = c.idorden ORDER BY c.secuencia", "@id", FilasCompras.Id(IdOrden))
     End Function
 
     ''' <summary>Lines of the order with that number; Filtro is given SQL over b (the header).</summary>

@@ -1,0 +1,53 @@
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+
+''' <summary>Compras > Importaciones: a new import (ImportacionesEdit) takes an order of the exterior from its list
+''' (ListaOrdenCabecera) with the order's lines, and Guardar writes the import.</summary>
+Public Class PantallasImportacionesTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    <Fact>
+    Public Sub Importacion_nueva_con_una_orden_se_guarda()
+        ' An order of the exterior with no observation and no origin order (NULL in the table), one line.
+        Dim orden = CInt(Ejecutar("INSERT INTO compras_orden_cabecera (numero_orden, fecha_emision, idpersona, codigo_moneda, tipo_cambio, importe_total, codigo_estado, local_exterior) " &
+                                  "VALUES (97032, @f, 2, '01', 3.5, 100, '03', 'E') RETURNING idorden", "@f", Now.Date))
+        Ejecutar("INSERT INTO compras_orden_detalle (idorden, secuencia, codigo_producto, descripcion_articulo, cantidad, cantidad_atendida, precio_unitario, importe_total, codigo_unimed, codigo_estado) " &
+                 "VALUES (@id, 1, '1000100001', 'TELA', 10, 0, 10, 100, '01', '03')", "@id", orden)
+        Dim glosa = "IMPORTACION " & Now.Ticks
+        ' ListaOrdenCabecera is a dialog: once its worker has listed the order, the order is chosen as a user does.
+        Dim elegir As EventHandler = Sub(s, e)
+                                         Dim lista = Application.OpenForms.OfType(Of ListaOrdenCabecera)().FirstOrDefault()
+                                         If lista Is Nothing OrElse Not lista.Visible Then Exit Sub
+                                         Dim tb = TryCast(Ctl(lista, "gcOrden").DataSource, DataTable)
+                                         If tb Is Nothing OrElse tb.Select("idorden = " & orden).Length = 0 Then Exit Sub
+                                         RemoveHandler Application.Idle, elegir
+                                         Ctl(lista, "gvOrden").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idorden = " & orden)(0))
+                                         Ctl(lista, "btnAceptar").PerformClick()
+                                     End Sub
+        Try
+            Using pantalla As New ImportacionesEdit
+                pantalla.Show()
+                Ctl(pantalla, "txtGlosa").EditValue = glosa
+                AddHandler Application.Idle, elegir
+                Ctl(pantalla, "btnAgregarOrden").PerformClick()
+                Dim linea = DirectCast(Ctl(pantalla, "gcProductos").DataSource, DataTable).Rows(0)
+                Assert.Equal(3.5D, CDec(linea("tipo_cambio")))
+                Ctl(pantalla, "btnGuardar").PerformClick()
+            End Using
+            Dim id = CInt(Ejecutar("SELECT idimportacion FROM importaciones WHERE glosa = @g", "@g", glosa))
+            Assert.Equal(orden, CInt(Ejecutar("SELECT idorden FROM importaciones_compras WHERE idimportacion = @id", "@id", id)))
+            Assert.Equal(100D, CDec(Ejecutar("SELECT valor_fob FROM importaciones_detalle WHERE idimportacion = @id AND codigo_producto = '1000100001'", "@id", id)))
+        Finally
+            RemoveHandler Application.Idle, elegir
+            For Each t In {"importaciones_compras", "importaciones_detalle", "importaciones_gastos", "importaciones"}
+                Ejecutar("DELETE FROM " & t & " WHERE idimportacion IN (SELECT idimportacion FROM importaciones WHERE glosa = @g)", "@g", glosa)
+            Next
+            Ejecutar("DELETE FROM compras_orden_detalle WHERE idorden = @id", "@id", orden)
+            Ejecutar("DELETE FROM compras_orden_cabecera WHERE idorden = @id", "@id", orden)
+        End Try
+    End Sub
+
+End Class
