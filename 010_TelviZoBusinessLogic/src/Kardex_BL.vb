@@ -19,6 +19,7 @@ Public Class Kardex_BL
     Friend Const Detalle As String = "SELECT d.idkardex, d.secuencia, d.codigo_producto, p.producto, d.codigo_unimed, d.codigo_unimed AS unidad_medida, d.cantidad, " &
         "d.precio_unitario, d.costo_movimiento, d.costo_movimientod, d.precio_venta, d.importe_total, d.idorden, d.idrequerimiento, d.idsolicitud, d.idpedido, " &
         "d.idseparacion, d.idkardex_referencia, d.idmaquinaria, d.partida, d.numero_lote, d.glosa_detalle, d.cantidad_facturada, d.cantidad_devuelta, d.codigo_estado, " &
+        "d.porc_descuento, d.cantidad * d.precio_unitario * d.porc_descuento / 100 AS descuento, d.importe_subtotal, d.importe_impuesto, d.glosa_detalle AS glosa, d.idkardex_referencia AS idguia, " &
         "k.idalmacen, k.fecha, k.tipo_movimiento, p.codigo_barras, p.flag_inafecto, p.flag_no_kardex, p.codigo_caja, p.codigo_botella, " &
         "CAST(NULL AS varchar(50)) AS codigo_producto_conversion, CAST(NULL AS varchar(50)) AS codigo_compra, CAST(NULL AS varchar(20)) AS cuenta_consumo, " &
         "CAST(NULL AS varchar(20)) AS cuenta_costo, 0 AS iditem_frente, d.cantidad AS cajas, CAST(0 AS numeric(18,4)) AS botellas, " &
@@ -131,9 +132,9 @@ Public Class Kardex_BL
             n += 1
             l.Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, precio_unitario, costo_movimiento, costo_movimientod, " &
                 "precio_venta, importe_total, idorden, idrequerimiento, idsolicitud, idpedido, idseparacion, idkardex_referencia, idmaquinaria, partida, numero_lote, " &
-                "glosa_detalle, codigo_estado) VALUES (@k, @n, @Codigo_Producto, @Codigo_UniMed, @Cantidad, @Precio_Unitario, @Costo_Movimiento, @Costo_MovimientoD, " &
+                "glosa_detalle, porc_descuento, importe_subtotal, importe_impuesto, codigo_estado) VALUES (@k, @n, @Codigo_Producto, @Codigo_UniMed, @Cantidad, @Precio_Unitario, @Costo_Movimiento, @Costo_MovimientoD, " &
                 "@Precio_venta, @Importe_total, NULLIF(@IdOrden, 0), NULLIF(@IdRequerimiento, 0), NULLIF(@Idsolicitud, 0), NULLIF(@idpedido, 0), NULLIF(@Idseparacion, 0), " &
-                "NULLIF(@Idkardex_referencia, 0), NULLIF(@Idmaquinaria, 0), @Partida, @numero_lote, @Glosa_detalle, COALESCE(@Codigo_Estado, '01'))",
+                "NULLIF(@Idkardex_referencia, 0), NULLIF(@Idmaquinaria, 0), @Partida, @numero_lote, @Glosa_detalle, @Porc_descuento, @Importe_subtotal, @Importe_impuesto, COALESCE(@Codigo_Estado, '01'))",
                 Datos.DeBE(d, "@k", BE.IdKardex, "@n", If(d.Secuencia > 0, d.Secuencia, n)))
         Next
         Return BE.IdKardex
