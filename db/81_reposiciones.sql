@@ -20,6 +20,8 @@ CREATE TABLE IF NOT EXISTS mb_demo.reposicion_cabecera (
   idreposicion_origen int DEFAULT 0, ubigeo_torbetor varchar(10), idkardex_origen int DEFAULT 0, idinterface int, idorden int DEFAULT 0,
   flag_enviado varchar(1) DEFAULT 'N', flag_aprobar varchar(1) DEFAULT 'N', flag_tienda varchar(1) DEFAULT 'N', estado_envio_cola varchar(2),
   idauditoria int DEFAULT 0);
+-- reposiciones_cabecera: the name the first commit's guide lists (TransferenciaCD, GuiaRemisionCorporativo) give the same header.
+CREATE OR REPLACE VIEW mb_demo.reposiciones_cabecera AS SELECT * FROM mb_demo.reposicion_cabecera;
 CREATE TABLE IF NOT EXISTS mb_demo.reposicion_detalle (
   idreposicion int NOT NULL, iditem int NOT NULL, codigo_producto varchar(30), cantidad numeric(18,4) DEFAULT 0, cantidad_asignada numeric(18,4) DEFAULT 0,
   cantidad_entregada numeric(18,4) DEFAULT 0, cantidad_atendida numeric(18,4) DEFAULT 0, cantidad_despachada numeric(18,4) DEFAULT 0,
