@@ -172,7 +172,7 @@ Partial Public Class ConsignacionEdit
             _detalle_be.Porc_descuento = drRow2("porc_descuento")
             _detalle_be.Importe_subtotal = drRow2("importe_subtotal")
             _detalle_be.Importe_impuesto = drRow2("importe_impuesto")
-            _detalle_be.Importe_subtotal = drRow2("importe_total")
+            _detalle_be.Importe_total = drRow2("importe_total")
             _detalle_be.Flag_inafecto = drRow2("flag_inafecto")
             _detalle_be.Costo_Movimiento = 0
             _detalle_be.Codigo_UniMed = Trim(drRow2("codigo_unimed"))

@@ -39,6 +39,7 @@ Public Class PantallasConsignacionTests
             Dim id = CInt(Ejecutar("SELECT idkardex FROM kardex WHERE glosa = @g AND flag_consignacion = 'S' AND codigo_documento = '008'", "@g", glosa))
             Assert.Equal(2D, CDec(Ejecutar("SELECT cantidad FROM detalle_kardex WHERE idkardex = @id AND codigo_producto = '1000100001'", "@id", id)))
             Assert.True(CDec(Ejecutar("SELECT importe_impuesto FROM detalle_kardex WHERE idkardex = @id", "@id", id)) > 0D)
+            Assert.Equal(0D, CDec(Ejecutar("SELECT importe_total - importe_subtotal - importe_impuesto FROM detalle_kardex WHERE idkardex = @id", "@id", id)))
         Finally
             Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE glosa = @g)", "@g", glosa)
             Ejecutar("DELETE FROM kardex WHERE glosa = @g", "@g", glosa)
