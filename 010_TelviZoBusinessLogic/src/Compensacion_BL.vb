@@ -54,6 +54,9 @@ Public Class Compensacion_BL
                            "@IdAuditoria FROM movimiento_provision WHERE idprovision = @IdProvision", Datos.DeBE(m))
             Next
         End If
+        ' A provision whose payments reach its total is settled (cancelado), and one no longer so is open again: the document pickers leave out settled ones.
+        l.Ejecutar("UPDATE provision a SET cancelado = CASE WHEN (SELECT ABS(COALESCE(SUM(y.importe_soles), 0)) FROM movimiento_provision y WHERE y.idprovision = a.idprovision) >= ABS(a.total_soles) " &
+                   "THEN 'S' ELSE 'N' END WHERE a.cancelado = 'S' OR a.idprovision IN (SELECT idprovision FROM movimiento_provision WHERE idcompensacion = @id)", "@id", BE.IdCompensacion)
         If BE_Doc_Mov IsNot Nothing Then
             For Each m In BE_Doc_Mov
                 l.Ejecutar("INSERT INTO movimiento_documento (idtransaccion, movimiento, fecha, codigo_moneda, importe, importe_mn, importe_me, tipo_cambio, glosa, idcompensacion, " &

@@ -56,7 +56,7 @@ Public Class Provision_BL
     Private Const Pagado As String = "ABS((SELECT COALESCE(SUM(y.importe_{0}), 0) FROM movimiento_provision y WHERE y.idprovision = a.idprovision AND {1}))"
 
     ''' <summary>Provisions of the year and month (0: any) meeting the given SQL filter (a: provision, b: its document type, c: its person),
-    ''' with what was paid on account and the balance of the total, the guarantee fund and the detraction, in soles and dollars.
+    ''' with what was paid on account and the balance of the total (negative for a credit note, so that it offsets an invoice), the guarantee fund and the detraction, in soles and dollars.
     ''' The flags of the callers choose among the same columns, which are all given.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal Anio As Integer, ByVal Mes As Integer, ByVal Filtro As String, ByVal Flag1 As Boolean, ByVal Flag2 As Boolean,
                                                  ByVal Flag3 As Boolean, Optional ByVal Flag4 As Boolean = False, Optional ByVal Flag5 As Boolean = False,
@@ -67,11 +67,11 @@ Public Class Provision_BL
             Dim acTotal = String.Format(Pagado, m, "COALESCE(y.es_detraccion, 'N') <> 'S' AND COALESCE(y.flag_fondo_garantia, 'N') <> 'S'")
             Dim acFg = String.Format(Pagado, m, "y.flag_fondo_garantia = 'S'")
             Dim acDet = String.Format(Pagado, m, "y.es_detraccion = 'S'")
-            cols.Append(", " & total & " AS neto_pagar_" & m & ", " & acTotal & " AS a_cuenta_total_" & m & ", " & total & " - " & acTotal & " AS saldo_total_" & m &
+            cols.Append(", " & total & " AS neto_pagar_" & m & ", " & acTotal & " AS a_cuenta_total_" & m & ", SIGN(a.total_" & m & ") * (" & total & " - " & acTotal & ") AS saldo_total_" & m &
                         ", " & acFg & " AS a_cuenta_fondo_garantia_" & m & ", ABS(a.fondo_garantia_" & m & ") - " & acFg & " AS saldo_fondo_garantia_" & m &
                         ", " & acDet & " AS a_cuenta_detraccion_" & m & ", ABS(a.detraccion_" & m & ") - " & acDet & " AS saldo_detraccion_" & m)
         Next
-        Return Datos.Tabla("SELECT a.idprovision, a.fecha, a.fecha AS fecha_documento, a.vencimiento, a.codigo_documento, a.documento, b.abreviado || ' ' || COALESCE(a.documento, '') AS doc, " &
+        Return Datos.Tabla("SELECT a.idprovision, a.fecha, a.fecha AS fecha_documento, a.vencimiento, a.codigo_documento, a.documento, b.abreviado || ' ' || COALESCE(a.documento, '') AS doc, COALESCE(b.flag_notacredito, 'N') AS flag_notacredito, " &
             "a.idpersona, a.tipo_persona, c.persona, c.numero_identidad, a.codigo_moneda, m.abreviado AS mon, a.tipo_cambio, a.glosa, a.total_soles, a.total_dolares, " &
             "CASE WHEN a.codigo_moneda = '02' THEN a.total_dolares ELSE a.total_soles END AS total, a.detraccion_soles, a.detraccion_dolares, a.fondo_garantia_soles, " &
             "a.fondo_garantia_dolares, pr.proyecto, a.idvoucher, v.idauditoria AS idauditoria_vou, v.voucher, " &
