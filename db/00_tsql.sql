@@ -85,6 +85,15 @@ CREATE FUNCTION public.convert_style(v numeric, fmt text) RETURNS text LANGUAGE 
 CREATE FUNCTION public.int_arg(v text) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT CASE WHEN btrim(v) = '' THEN '0' ELSE v END $$;
 CREATE FUNCTION public.int_arg(v anyelement) RETURNS anyelement LANGUAGE sql IMMUTABLE AS $$ SELECT v $$;
 
+-- ISNULL(x, '') (the stand-in's isnull_blank): '' takes x's type as T-SQL converts it, 0 for a number, 1900-01-01 for a date.
+CREATE FUNCTION public.isnull_blank(v text, d text) RETURNS text LANGUAGE sql IMMUTABLE AS $$ SELECT COALESCE(v, d) $$;
+CREATE FUNCTION public.isnull_blank(v smallint, d text) RETURNS smallint LANGUAGE sql IMMUTABLE AS $$ SELECT COALESCE(v, CAST(int_arg(d) AS smallint)) $$;
+CREATE FUNCTION public.isnull_blank(v integer, d text) RETURNS integer LANGUAGE sql IMMUTABLE AS $$ SELECT COALESCE(v, CAST(int_arg(d) AS integer)) $$;
+CREATE FUNCTION public.isnull_blank(v bigint, d text) RETURNS bigint LANGUAGE sql IMMUTABLE AS $$ SELECT COALESCE(v, CAST(int_arg(d) AS bigint)) $$;
+CREATE FUNCTION public.isnull_blank(v numeric, d text) RETURNS numeric LANGUAGE sql IMMUTABLE AS $$ SELECT COALESCE(v, CAST(int_arg(d) AS numeric)) $$;
+CREATE FUNCTION public.isnull_blank(v double precision, d text) RETURNS double precision LANGUAGE sql IMMUTABLE AS $$ SELECT COALESCE(v, CAST(int_arg(d) AS double precision)) $$;
+CREATE FUNCTION public.isnull_blank(v timestamp, d text) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $$ SELECT COALESCE(v, CASE WHEN btrim(d) = '' THEN timestamp '1900-01-01' ELSE CAST(d AS timestamp) END) $$;
+
 -- A date as text (CONVERT(char(10), d, 23)) compared with a date or datetime, as T-SQL converts it.
 DO $$
 DECLARE op text; fn text; t text;

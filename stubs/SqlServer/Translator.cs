@@ -611,6 +611,9 @@ static class Translator
         switch (name)
         {
             // ISNULL(x, 0): a number literal goes as an untyped literal, so that it takes x's type as in T-SQL.
+            // ISNULL(x, ''): T-SQL converts '' to x's type (0 for a number), which isnull_blank (db/00_tsql.sql) does by x's type.
+            case "ISNULL" when a.Count == 2 && a[1].Where(t => t.Kind != K.Ws).ToList() is { Count: 1 } d && d[0].Kind == K.Str && d[0].Text == "":
+                return Join("isnull_blank(", a[0], ", '')");
             case "ISNULL" when a.Count == 2: return Join("COALESCE(", a[0], ",", Untyped(a[1]), ")");
             case "GETDATE" or "SYSDATETIME" or "GETUTCDATE" when a.Count == 0:
                 return Join(name == "GETUTCDATE" ? "(now() AT TIME ZONE 'UTC')::timestamp(3)" : "LOCALTIMESTAMP(3)");
