@@ -25,6 +25,7 @@ Public Class FinanzasContabilidadTests
 
     <Fact>
     Public Sub Ventas_por_contabilizar_llegan_sin_marcar_y_con_su_periodo()
+        DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), Nothing, Nothing)
         Dim ventas = Documento_Transaccion_BL.Listar_Todos_Cabecera(New Date(2000, 1, 1), New Date(2100, 1, 1), "c.flag_venta='S'")
         Assert.Equal(GetType(Boolean), ventas.Columns("ok").DataType)
         Assert.NotEmpty(ventas.Rows)
