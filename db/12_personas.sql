@@ -80,10 +80,11 @@ CREATE TABLE IF NOT EXISTS mb_demo.rs_persona (
 INSERT INTO mb_demo.persona (idpersona, persona, tipo_identidad, numero_identidad, direccion, flag_pnatural, flag_multiple, codigo_forpag, email1) VALUES
     (1, 'CLIENTES VARIOS', '02', '00000000', '-', 'S', 'S', '01', NULL),
     (2, 'PROVEEDOR DEMO S.A.C.', '01', '20100130204', 'AV. INDUSTRIAL 456, LIMA', 'N', 'N', '01', 'ventas@proveedor.example'),
-    (3, 'PEREZ GOMEZ JUAN', '02', '12345678', 'JR. LOS OLIVOS 789, LIMA', 'S', 'N', '01', 'jperez@localhost');
+    (3, 'PEREZ GOMEZ JUAN', '02', '12345678', 'JR. LOS OLIVOS 789, LIMA', 'S', 'N', '01', 'jperez@localhost'),
+    (15, 'CLIENTE DEMO S.A.C.', '01', '20601234565', 'AV. JAVIER PRADO 1234, SAN ISIDRO', 'N', 'N', '01', 'compras@cliente.example');
 UPDATE mb_demo.persona SET apellido_paterno = 'PEREZ', apellido_materno = 'GOMEZ', nombres = 'JUAN' WHERE idpersona = 3;
-SELECT setval(pg_get_serial_sequence('mb_demo.persona', 'idpersona'), 3);
-INSERT INTO mb_demo.persona_tipo (idpersona, tipo) VALUES (1, 1), (2, 2), (3, 3);
+SELECT setval(pg_get_serial_sequence('mb_demo.persona', 'idpersona'), 15);
+INSERT INTO mb_demo.persona_tipo (idpersona, tipo) VALUES (1, 1), (2, 2), (3, 3), (15, 1);
 
 INSERT INTO mb_demo.area (idarea, area) VALUES (1, 'ADMINISTRACION'), (2, 'VENTAS'), (3, 'ALMACEN');
 INSERT INTO mb_demo.cargo (idcargo, cargo) VALUES (1, 'GERENTE'), (2, 'VENDEDOR'), (3, 'ALMACENERO');

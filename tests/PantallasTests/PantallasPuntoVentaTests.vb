@@ -116,7 +116,7 @@ Public Class PantallasPuntoVentaTests
             Dim caja = cajas.Select("descripcion = 'CAJA 1 TIENDA DEMO'")(0)
             Ctl(pantalla, "cbCaja").EditValue = caja("indice")
             banco = caja("codigo_banco") : cuenta = caja("cuenta_banco")
-            Ctl(pantalla, "cboVendedor").Codigo = 21
+            Ctl(pantalla, "cboVendedor").Codigo = 3
             Ctl(pantalla, "txtNumeroOperacion").EditValue = "OP-31"
             Ctl(pantalla, "txtImporte").EditValue = 150D
             Ctl(pantalla, "btnGuardar").PerformClick()
