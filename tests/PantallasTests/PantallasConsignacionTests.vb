@@ -23,6 +23,9 @@ Public Class PantallasConsignacionTests
                                                 f.Aceptar(True)
                                             Next
                                         End Sub
+        ' The line dialog refuses a product with no stock in the warehouse (almacen_saldo): the test brings its own.
+        Ejecutar("INSERT INTO almacen_saldo (idalmacen, codigo_producto, saldo) VALUES (1, '1000100001', 0) ON CONFLICT DO NOTHING")
+        Ejecutar("UPDATE almacen_saldo SET saldo = saldo + 2 WHERE idalmacen = 1 AND codigo_producto = '1000100001'")
         Try
             Using t As New Timer With {.Interval = 200}
                 AddHandler t.Tick, responder
@@ -43,6 +46,7 @@ Public Class PantallasConsignacionTests
         Finally
             Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE glosa = @g)", "@g", glosa)
             Ejecutar("DELETE FROM kardex WHERE glosa = @g", "@g", glosa)
+            Ejecutar("UPDATE almacen_saldo SET saldo = saldo - 2 WHERE idalmacen = 1 AND codigo_producto = '1000100001'")
         End Try
     End Sub
 
