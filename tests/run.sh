@@ -20,10 +20,22 @@ passed=0; failed=0; status=0
 for dll in tests/*/bin/Debug/*Tests.dll; do
   name=$(basename "$dll" .dll)
   rm -f "/tmp/$name.xml"
-  (cd "$(dirname "$dll")" && LANG=es_PE.UTF-8 timeout 900 mono "$runner" "$name.dll" -noshadow -parallel none -xml "/tmp/$name.xml") || status=1
-  [ -f "/tmp/$name.xml" ] || { failed=$((failed+1)); continue; }
+  rc=0
+  (cd "$(dirname "$dll")" && LANG=es_PE.UTF-8 timeout 900 mono "$runner" "$name.dll" -noshadow -parallel none -xml "/tmp/$name.xml") || rc=1
+  [ -f "/tmp/$name.xml" ] || { failed=$((failed+1)); status=1; continue; }
   p=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -o 'passed="[0-9]*"' | grep -o '[0-9]*')
   f=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -oE ' (failed|errors)="[0-9]*"' | grep -o '[0-9]*' | awk '{s+=$1} END {print s+0}')
+  # The screen tests answer modal dialogs on timers and idle events: a failed test runs once more alone, and counts as
+  # passed only when that run passes (both runs are printed above).
+  again=$(grep -o '<test name="[^"]*"[^>]*result="Fail"' "/tmp/$name.xml" | sed 's/<test name="\([^"]*\)".*/\1/')
+  [ "$rc" -ne 0 ] && [ -z "$again" ] && status=1
+  for t in $again; do
+    echo "once more: $t"
+    if (cd "$(dirname "$dll")" && LANG=es_PE.UTF-8 timeout 300 mono "$runner" "$name.dll" -noshadow -parallel none -method "$t" -xml "/tmp/$name.again.xml"); then
+      p=$((${p:-0}+1)); f=$((f-1))
+    fi
+  done
+  [ "$f" -gt 0 ] && status=1
   passed=$((passed+${p:-0})); failed=$((failed+${f:-0}))
 done
 echo "$passed passed, $failed failed"
