@@ -202,13 +202,8 @@ Partial Public Class ParteEdit
 
             BEDetalles.Add(d)
 
-            ' Entries add the row quantity and exits subtract it. Any other movement type leaves
-            ' balances untouched.
-            If cbMovimiento.GetColumnValue("entrada_salida") = "E" Then
-                BLAlmacenSaldos.Actualiza(row("codigo_producto"), BE.IdAlmacen, " + " & row("cantidad"))
-            ElseIf cbMovimiento.GetColumnValue("entrada_salida") = "S" Then
-                BLAlmacenSaldos.Actualiza(row("codigo_producto"), BE.IdAlmacen, " - " & row("cantidad"))
-            End If
+            ' The balances (almacen_saldo) move as Kardex_BL saves the document: entries add the
+            ' row quantity and exits subtract it, for this warehouse and a transfer's destination.
         Next
 
         BE.Detalles = BEDetalles

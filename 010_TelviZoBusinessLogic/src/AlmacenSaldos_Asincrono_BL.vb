@@ -6,11 +6,27 @@ Public Class AlmacenSaldos_Asincrono_BL
         Dim s = CStr(If(Movimiento, "")).Replace(" ", "")
         Dim c = CDec(Val(s.TrimStart("+"c, "-"c)))
         If s.StartsWith("-") Then c = -c
-        If Datos.Ejecutar("UPDATE almacen_saldo SET saldo = saldo + @c, fecha = CURRENT_TIMESTAMP WHERE idalmacen = @a AND codigo_producto = @p",
-                          "@a", Kardex_BL.Id(IdAlmacen), "@p", CStr(Codigo_Producto), "@c", c) = 0 Then
-            Datos.Ejecutar("INSERT INTO almacen_saldo (idalmacen, codigo_producto, saldo, fecha) VALUES (@a, @p, @c, CURRENT_TIMESTAMP)",
-                           "@a", Kardex_BL.Id(IdAlmacen), "@p", CStr(Codigo_Producto), "@c", c)
+        Using l As New Datos.Lote()
+            Mover(l, Codigo_Producto, IdAlmacen, c)
+            l.Confirmar()
+        End Using
+    End Sub
+
+    ''' <summary>Moves the balance of the product in the warehouse by Cantidad (negative for an exit) in the lote.</summary>
+    Friend Shared Sub Mover(l As Datos.Lote, ByVal Codigo_Producto As Object, ByVal IdAlmacen As Object, Cantidad As Decimal)
+        If l.Ejecutar("UPDATE almacen_saldo SET saldo = saldo + @c, fecha = CURRENT_TIMESTAMP WHERE idalmacen = @a AND codigo_producto = @p",
+                      "@a", Kardex_BL.Id(IdAlmacen), "@p", CStr(Codigo_Producto), "@c", Cantidad) = 0 Then
+            l.Ejecutar("INSERT INTO almacen_saldo (idalmacen, codigo_producto, saldo, fecha) VALUES (@a, @p, @c, CURRENT_TIMESTAMP)",
+                       "@a", Kardex_BL.Id(IdAlmacen), "@p", CStr(Codigo_Producto), "@c", Cantidad)
         End If
+    End Sub
+
+    ''' <summary>Moves the balances by the lines of the stored documents that Sql gives (idalmacen, codigo_producto and the quantity
+    ''' with its sign: an entry in, an exit out), times Signo (-1 to undo them).</summary>
+    Friend Shared Sub MoverDocumento(l As Datos.Lote, Signo As Integer, Sql As String, ParamArray p() As Object)
+        For Each r As DataRow In l.Tabla(Sql, p).Rows
+            Mover(l, r(1), r(0), Signo * CDec(r(2)))
+        Next
     End Sub
 
 End Class

@@ -137,8 +137,15 @@ Public Class Kardex_BL
                 "NULLIF(@Idkardex_referencia, 0), NULLIF(@Idmaquinaria, 0), @Partida, @numero_lote, @Glosa_detalle, @Porc_descuento, @Importe_subtotal, @Importe_impuesto, COALESCE(@Codigo_Estado, '01'))",
                 Datos.DeBE(d, "@k", BE.IdKardex, "@n", If(d.Secuencia > 0, d.Secuencia, n)))
         Next
+        Saldos(l, BE.IdKardex, 1)
         Return BE.IdKardex
     End Function
+
+    ''' <summary>Moves almacen_saldo by the lines of the stored document (not annulled): Signo 1 as it is saved, -1 before it is replaced, annulled or deleted.</summary>
+    Private Shared Sub Saldos(l As Datos.Lote, IdKardex As Integer, Signo As Integer)
+        AlmacenSaldos_Asincrono_BL.MoverDocumento(l, Signo, "SELECT k.idalmacen, d.codigo_producto, COALESCE(" & Stock & ", 0) " & Movs &
+                                                  " AND k.idkardex = @k GROUP BY k.idalmacen, d.codigo_producto", "@k", IdKardex)
+    End Sub
 
     ''' <summary>Saves the document; BEMovInverso, when given, is the opposite document of a transfer (the entry into the destination),
     ''' saved with the same lines and linked to it; BE_Req, when given, gets the quantities served, and so do the purchase orders of the lines; EnvioMQ (an EnviarColaMQ of 008),
@@ -183,6 +190,7 @@ Public Class Kardex_BL
         Dim idk = BE.IdKardex, aud = l.Auditar(BE.IdAuditoria, "MODIFICACION")
         Dim viejo = l.Tabla("SELECT numero_documento, tipo_movimiento FROM kardex WHERE idkardex = @k", "@k", idk)
         If viejo.Rows.Count = 0 Then Return
+        Saldos(l, idk, -1)
         l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", idk)
         l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", idk)
         BE.IdAuditoria = aud
@@ -218,8 +226,13 @@ Public Class Kardex_BL
 
     ''' <summary>Annuls the document (state 05) and the documents made from it (its opposite entry).</summary>
     Public Shared Function Anula(ByVal IdKardex As Object, ByVal IdAuditoria As Object, ByVal Documento As Object, ByVal IdAlmacen As Object, ByVal IdVoucher As Object) As Boolean
-        Dim aud = Datos.Auditar(Id(IdAuditoria), "ANULACION", CStr(If(Documento, "")))
-        Return Datos.Ejecutar("UPDATE kardex SET codigo_estado = '05', idauditoria = @aud WHERE idkardex = @k AND codigo_estado <> '05'", "@k", Id(IdKardex), "@aud", aud) > 0
+        Using l As New Datos.Lote()
+            Dim aud = l.Auditar(Id(IdAuditoria), "ANULACION", CStr(If(Documento, "")))
+            Saldos(l, Id(IdKardex), -1)
+            Dim n = l.Ejecutar("UPDATE kardex SET codigo_estado = '05', idauditoria = @aud WHERE idkardex = @k AND codigo_estado <> '05'", "@k", Id(IdKardex), "@aud", aud)
+            l.Confirmar()
+            Return n > 0
+        End Using
     End Function
 
     ''' <summary>The same from a list screen, which gives the id and the audit trail only.</summary>
@@ -241,6 +254,7 @@ Public Class Kardex_BL
 
     Public Shared Function EliminaDocumento(ByVal IdKardex As Object) As Boolean
         Using l As New Datos.Lote()
+            Saldos(l, Id(IdKardex), -1)
             l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", Id(IdKardex))
             Dim n = l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", Id(IdKardex))
             l.Confirmar()

@@ -29,14 +29,25 @@ Public Class Kardex_POS_BL
                     "codigo_estado) VALUES (@g, @n, @Codigo_Producto, @Codigo_UniMed, @Cantidad, @Precio_Unitario, @Costo_Movimiento, @Stock_Anterior, COALESCE(@Codigo_Estado, '01'))",
                     Datos.DeBE(d, "@g", BE.Codigo_Guia_Almacen, "@n", If(d.Secuencia > 0, d.Secuencia, n)))
             Next
+            AlmacenSaldos_Asincrono_BL.MoverDocumento(l, 1, Saldos, "@g", BE.Codigo_Guia_Almacen, "@alm", BE.Codigo_Almacen)
             l.Confirmar()
         End Using
         Return BE.Numero_Documento
     End Function
 
+    ''' <summary>The lines of a guide not annulled (@g) as almacen_saldo moves: its warehouse, product and quantity, in for an entry (I), out for an exit (S).</summary>
+    Private Const Saldos As String = "SELECT g.codigo_almacen, d.codigo_producto, SUM(CASE WHEN g.tipo_mov_i_s = 'S' THEN -d.cantidad ELSE d.cantidad END) " &
+        "FROM guia_almacen g JOIN guia_almacen_detalle d ON d.codigo_guia_almacen = g.codigo_guia_almacen WHERE g.codigo_guia_almacen = @g AND g.codigo_almacen = @alm AND g.codigo_estado <> '05' " &
+        "AND d.cantidad IS NOT NULL GROUP BY g.codigo_almacen, d.codigo_producto"
+
     Public Shared Function Anula(ByVal Codigo_Almacen As Object, ByVal Codigo_Guia_Almacen As Object) As Boolean
-        Return Datos.Ejecutar("UPDATE guia_almacen SET codigo_estado = '05' WHERE codigo_guia_almacen = @g AND codigo_almacen = @alm AND codigo_estado <> '05'",
-                              "@g", Kardex_BL.Id(Codigo_Guia_Almacen), "@alm", CStr(If(Codigo_Almacen, ""))) > 0
+        Using l As New Datos.Lote()
+            AlmacenSaldos_Asincrono_BL.MoverDocumento(l, -1, Saldos, "@g", Kardex_BL.Id(Codigo_Guia_Almacen), "@alm", CStr(If(Codigo_Almacen, "")))
+            Dim n = l.Ejecutar("UPDATE guia_almacen SET codigo_estado = '05' WHERE codigo_guia_almacen = @g AND codigo_almacen = @alm AND codigo_estado <> '05'",
+                               "@g", Kardex_BL.Id(Codigo_Guia_Almacen), "@alm", CStr(If(Codigo_Almacen, "")))
+            l.Confirmar()
+            Return n > 0
+        End Using
     End Function
 
     ''' <summary>Lines of the guide (with the product's name); SoloActivas leaves out annulled lines.</summary>

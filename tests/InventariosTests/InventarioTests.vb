@@ -30,6 +30,7 @@ Public Class InventarioTests
         Dim ingreso = Parte(a, True, p, 10, Now.AddMinutes(-1), 5)
         Dim salida = Parte(a, False, p, 4, Now)
         Assert.Equal(6D, Kardex_BL.buscarStock(p, a))
+        Assert.Equal(6D, Saldo(a, p))
         Assert.Equal("S", Kardex_BL.Obtener_Cabecera(salida).Tipo_movimiento)
         Assert.Equal(1, Kardex_BL.Obtener_Cabecera(ingreso).Numero_Documento)
         Assert.Equal("2", Almacen_BL.Obtener_Numero_Documento("E", a))
@@ -39,7 +40,18 @@ Public Class InventarioTests
         Assert.Equal(5D, CDec(Kardex_BL.Listar_Todos_Detalles(salida, a).Rows(0)("costo_movimiento")))
         Assert.True(Kardex_BL.Anula(salida, 0, "008", a, 0))
         Assert.Equal(10D, Kardex_BL.buscarStock(p, a))
+        Assert.Equal(10D, Saldo(a, p))
     End Sub
+
+    ''' <summary>The running balance (almacen_saldo) that the register and the quick sale read.</summary>
+    Private Shared Function Saldo(IdAlmacen As Integer, Producto As String) As Decimal
+        Using cn As New SqlClient.SqlConnection(General.Conexion()), cmd As New SqlClient.SqlCommand("SELECT saldo FROM almacen_saldo WHERE idalmacen = @a AND codigo_producto = @p", cn)
+            cmd.Parameters.AddWithValue("@a", IdAlmacen)
+            cmd.Parameters.AddWithValue("@p", Producto)
+            cn.Open()
+            Return CDec(cmd.ExecuteScalar())
+        End Using
+    End Function
 
     <Fact>
     Public Sub Stock_por_criterios_y_a_una_fecha()

@@ -44,6 +44,9 @@ Public Class PantallasConsignacionTests
             Assert.True(CDec(Ejecutar("SELECT importe_impuesto FROM detalle_kardex WHERE idkardex = @id", "@id", id)) > 0D)
             Assert.Equal(0D, CDec(Ejecutar("SELECT importe_total - importe_subtotal - importe_impuesto FROM detalle_kardex WHERE idkardex = @id", "@id", id)))
         Finally
+            ' Saving took the line's quantity out of the balance: the test gives it back with its own 2.
+            Ejecutar("UPDATE almacen_saldo SET saldo = saldo + COALESCE((SELECT SUM(d.cantidad) FROM detalle_kardex d JOIN kardex k ON k.idkardex = d.idkardex " &
+                     "WHERE k.glosa = @g AND k.idalmacen = 1 AND d.codigo_producto = '1000100001'), 0) WHERE idalmacen = 1 AND codigo_producto = '1000100001'", "@g", glosa)
             Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE glosa = @g)", "@g", glosa)
             Ejecutar("DELETE FROM kardex WHERE glosa = @g", "@g", glosa)
             Ejecutar("UPDATE almacen_saldo SET saldo = saldo - 2 WHERE idalmacen = 1 AND codigo_producto = '1000100001'")
