@@ -462,40 +462,40 @@ Partial Class ParteEditMovInternos
         Me.cmdSalir.Name = "cmdSalir"
         Me.cmdSalir.Size = New System.Drawing.Size(100, 24)
         Me.cmdSalir.Text = "Salir"
-        Me.lblAlmacenDestino.Location = New System.Drawing.Point(4, 21)
+        Me.lblAlmacenDestino.Location = New System.Drawing.Point(10, 241)
         Me.lblAlmacenDestino.Name = "lblAlmacenDestino"
         Me.lblAlmacenDestino.Text = "Almacén Destino"
-        Me.cboAlmacenDestino.Location = New System.Drawing.Point(94, 18)
+        Me.cboAlmacenDestino.Location = New System.Drawing.Point(100, 238)
         Me.cboAlmacenDestino.Name = "cboAlmacenDestino"
         Me.cboAlmacenDestino.Size = New System.Drawing.Size(225, 22)
-        Me.lblSucursal.Location = New System.Drawing.Point(329, 21)
+        Me.lblSucursal.Location = New System.Drawing.Point(335, 241)
         Me.lblSucursal.Name = "lblSucursal"
         Me.lblSucursal.Text = "Sucursal"
-        Me.cboSucursal.Location = New System.Drawing.Point(419, 18)
+        Me.cboSucursal.Location = New System.Drawing.Point(425, 238)
         Me.cboSucursal.Name = "cboSucursal"
         Me.cboSucursal.Size = New System.Drawing.Size(225, 22)
-        Me.lblObra.Location = New System.Drawing.Point(654, 21)
+        Me.lblObra.Location = New System.Drawing.Point(660, 241)
         Me.lblObra.Name = "lblObra"
         Me.lblObra.Text = "Obra"
-        Me.cboObra.Location = New System.Drawing.Point(744, 18)
+        Me.cboObra.Location = New System.Drawing.Point(750, 238)
         Me.cboObra.Name = "cboObra"
         Me.cboObra.Size = New System.Drawing.Size(225, 22)
-        Me.lblVendedor.Location = New System.Drawing.Point(4, 47)
+        Me.lblVendedor.Location = New System.Drawing.Point(10, 267)
         Me.lblVendedor.Name = "lblVendedor"
         Me.lblVendedor.Text = "Vendedor"
-        Me.cboVendedor.Location = New System.Drawing.Point(94, 44)
+        Me.cboVendedor.Location = New System.Drawing.Point(100, 264)
         Me.cboVendedor.Name = "cboVendedor"
         Me.cboVendedor.Size = New System.Drawing.Size(225, 22)
-        Me.lblVarios.Location = New System.Drawing.Point(329, 47)
+        Me.lblVarios.Location = New System.Drawing.Point(335, 267)
         Me.lblVarios.Name = "lblVarios"
         Me.lblVarios.Text = "Varios"
-        Me.cboGeneral.Location = New System.Drawing.Point(419, 44)
+        Me.cboGeneral.Location = New System.Drawing.Point(425, 264)
         Me.cboGeneral.Name = "cboGeneral"
         Me.cboGeneral.Size = New System.Drawing.Size(225, 22)
-        Me.lblEstablecimientos.Location = New System.Drawing.Point(654, 47)
+        Me.lblEstablecimientos.Location = New System.Drawing.Point(660, 267)
         Me.lblEstablecimientos.Name = "lblEstablecimientos"
         Me.lblEstablecimientos.Text = "Establecimiento"
-        Me.cboEstablecimientos.Location = New System.Drawing.Point(744, 44)
+        Me.cboEstablecimientos.Location = New System.Drawing.Point(750, 264)
         Me.cboEstablecimientos.Name = "cboEstablecimientos"
         Me.cboEstablecimientos.Size = New System.Drawing.Size(225, 22)
         Me.lbDocumentoFactura.Location = New System.Drawing.Point(4, 21)
@@ -515,18 +515,6 @@ Partial Class ParteEditMovInternos
         Me.txtNumeroDocumentoFactura.Size = New System.Drawing.Size(160, 22)
         Me.GridControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdSalir.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.gbDatosAdicionales.Controls.Add(Me.lblAlmacenDestino)
-        Me.gbDatosAdicionales.Controls.Add(Me.cboAlmacenDestino)
-        Me.gbDatosAdicionales.Controls.Add(Me.lblSucursal)
-        Me.gbDatosAdicionales.Controls.Add(Me.cboSucursal)
-        Me.gbDatosAdicionales.Controls.Add(Me.lblObra)
-        Me.gbDatosAdicionales.Controls.Add(Me.cboObra)
-        Me.gbDatosAdicionales.Controls.Add(Me.lblVendedor)
-        Me.gbDatosAdicionales.Controls.Add(Me.cboVendedor)
-        Me.gbDatosAdicionales.Controls.Add(Me.lblVarios)
-        Me.gbDatosAdicionales.Controls.Add(Me.cboGeneral)
-        Me.gbDatosAdicionales.Controls.Add(Me.lblEstablecimientos)
-        Me.gbDatosAdicionales.Controls.Add(Me.cboEstablecimientos)
         Me.gbReferencia.Controls.Add(Me.lbDocumentoFactura)
         Me.gbReferencia.Controls.Add(Me.busDocumentoFactura)
         Me.gbReferencia.Controls.Add(Me.lbNumeroDocumentoFactura)
@@ -564,6 +552,18 @@ Partial Class ParteEditMovInternos
         Me.Controls.Add(Me.cboUsuarioReferencia2)
         Me.Controls.Add(Me.lblOT)
         Me.Controls.Add(Me.txtOT)
+        Me.Controls.Add(Me.lblAlmacenDestino)
+        Me.Controls.Add(Me.cboAlmacenDestino)
+        Me.Controls.Add(Me.lblSucursal)
+        Me.Controls.Add(Me.cboSucursal)
+        Me.Controls.Add(Me.lblObra)
+        Me.Controls.Add(Me.cboObra)
+        Me.Controls.Add(Me.lblVendedor)
+        Me.Controls.Add(Me.cboVendedor)
+        Me.Controls.Add(Me.lblVarios)
+        Me.Controls.Add(Me.cboGeneral)
+        Me.Controls.Add(Me.lblEstablecimientos)
+        Me.Controls.Add(Me.cboEstablecimientos)
         Me.Controls.Add(Me.gbDatosAdicionales)
         Me.Controls.Add(Me.gbReferencia)
         Me.Controls.Add(Me.LabelControl5)

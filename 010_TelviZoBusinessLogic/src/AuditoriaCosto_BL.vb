@@ -8,8 +8,8 @@ Public Class AuditoriaCosto_BL
     ''' <summary>Per brand, category and line: number of products (poblacion), mean, standard deviation, median of the entry costs and the
     ''' coefficient of variation (coef = std / mean); Filtro is given SQL (aliases k, d, p).</summary>
     Public Shared Function GetProductoParaReprocesarCosto(ByVal Desde As Date, ByVal Hasta As Date, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla("SELECT ROW_NUMBER() OVER (ORDER BY p.marca, p.categoria, p.linea) AS item, p.marca, p.categoria, p.linea, COUNT(DISTINCT d.codigo_producto) AS poblacion, AVG(d.costo_movimiento) AS costo_promedio, COALESCE(STDDEV_SAMP(d.costo_movimiento), 0) AS std, " &
-            "PERCENTILE_CONT(0.5) WITHIN GROUP (ORDER BY d.costo_movimiento) AS mediana, COALESCE(STDDEV_SAMP(d.costo_movimiento), 0) / NULLIF(AVG(d.costo_movimiento), 0) AS coef " &
+        Return Datos.Tabla("SELECT ROW_NUMBER() OVER (ORDER BY p.marca, p.categoria, p.linea) AS item, p.marca, p.categoria, p.linea, COUNT(DISTINCT d.codigo_producto) AS poblacion, AVG(d.costo_movimiento / NULLIF(d.cantidad, 0)) AS costo_promedio, COALESCE(STDDEV_SAMP(d.costo_movimiento / NULLIF(d.cantidad, 0)), 0) AS std, " &
+            "PERCENTILE_CONT(0.5) WITHIN GROUP (ORDER BY (d.costo_movimiento / NULLIF(d.cantidad, 0))) AS mediana, COALESCE(STDDEV_SAMP(d.costo_movimiento / NULLIF(d.cantidad, 0)), 0) / NULLIF(AVG(d.costo_movimiento / NULLIF(d.cantidad, 0)), 0) AS coef " &
             Entradas & Datos.Filtro(Filtro) & " GROUP BY p.marca, p.categoria, p.linea ORDER BY p.marca, p.categoria, p.linea",
             "@d", Desde.Date, "@h", Hasta.Date.AddDays(1))
     End Function
@@ -18,12 +18,12 @@ Public Class AuditoriaCosto_BL
     ''' stock, and flag_Reprocesar when the spread of the entry costs exceeds the parameter's coefficient.</summary>
     Public Shared Function Listar_Detalle(ByVal Desde As Date, ByVal Hasta As Date, ByVal Marca As Object, ByVal Categoria As Object, ByVal Linea As Object) As DataTable
         Dim coef = Val(If(ParametroInventarios_BL.Obtener().Audit_costo_valorcoeficiente, "0.3"))
-        Return Datos.Tabla("SELECT k.idalmacen, al.almacen, d.codigo_producto, p.producto, MIN(d.costo_movimiento) AS min_costo_oc, MAX(d.costo_movimiento) AS max_costo_oc, " &
-            "AVG(d.costo_movimiento) AS costo_promedio, (SELECT x.costo_movimiento FROM detalle_kardex x JOIN kardex y ON y.idkardex = x.idkardex WHERE y.codigo_estado <> '05' " &
+        Return Datos.Tabla("SELECT k.idalmacen, al.almacen, d.codigo_producto, p.producto, MIN(d.costo_movimiento / NULLIF(d.cantidad, 0)) AS min_costo_oc, MAX(d.costo_movimiento / NULLIF(d.cantidad, 0)) AS max_costo_oc, " &
+            "AVG(d.costo_movimiento / NULLIF(d.cantidad, 0)) AS costo_promedio, (SELECT x.costo_movimiento / NULLIF(x.cantidad, 0) FROM detalle_kardex x JOIN kardex y ON y.idkardex = x.idkardex WHERE y.codigo_estado <> '05' " &
             "AND y.tipo_movimiento = 'E' AND y.idalmacen = k.idalmacen AND x.codigo_producto = d.codigo_producto ORDER BY y.fecha DESC LIMIT 1) AS costo_movimiento, " &
-            "AVG(d.costo_movimiento) AS costo_pc, (SELECT SUM(CASE WHEN y.tipo_movimiento = 'S' THEN -x.cantidad ELSE x.cantidad END) FROM kardex y JOIN detalle_kardex x ON x.idkardex = y.idkardex " &
+            "AVG(d.costo_movimiento / NULLIF(d.cantidad, 0)) AS costo_pc, (SELECT SUM(CASE WHEN y.tipo_movimiento = 'S' THEN -x.cantidad ELSE x.cantidad END) FROM kardex y JOIN detalle_kardex x ON x.idkardex = y.idkardex " &
             "WHERE y.codigo_estado <> '05' AND y.idalmacen = k.idalmacen AND x.codigo_producto = d.codigo_producto AND y.fecha < @h) AS stock_fecha, " &
-            "CASE WHEN COALESCE(STDDEV_SAMP(d.costo_movimiento), 0) / NULLIF(AVG(d.costo_movimiento), 0) > @coef THEN TRUE ELSE FALSE END AS flag_Reprocesar " &
+            "CASE WHEN COALESCE(STDDEV_SAMP(d.costo_movimiento / NULLIF(d.cantidad, 0)), 0) / NULLIF(AVG(d.costo_movimiento / NULLIF(d.cantidad, 0)), 0) > @coef THEN TRUE ELSE FALSE END AS flag_Reprocesar " &
             Entradas.Replace("LEFT JOIN producto p", "LEFT JOIN almacen al ON al.idalmacen = k.idalmacen LEFT JOIN producto p") &
             " AND COALESCE(p.marca, '') = @mar AND COALESCE(p.categoria, '') = @cat AND COALESCE(p.linea, '') = @lin " &
             "GROUP BY k.idalmacen, al.almacen, d.codigo_producto, p.producto ORDER BY p.producto",

@@ -3,7 +3,9 @@
 Public Class ConsultasStock_BL
 
     Private Const Signo As String = "CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END"
-    Private Const CostoProm As String = "COALESCE(SUM(CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad * d.costo_movimiento END) / " &
+    ''' <summary>The line's value with its sign: costo_movimiento is the line's total (quantity times unit cost), as the warehouse screens write it.</summary>
+    Private Const Valor As String = "CASE WHEN k.tipo_movimiento = 'S' THEN -d.costo_movimiento ELSE d.costo_movimiento END"
+    Private Const CostoProm As String = "COALESCE(SUM(CASE WHEN k.tipo_movimiento = 'E' THEN d.costo_movimiento END) / " &
         "NULLIF(SUM(CASE WHEN k.tipo_movimiento = 'E' AND d.costo_movimiento > 0 THEN d.cantidad END), 0), 0)"
     Private Const Prod As String = "p.producto, p.categoria, p.linea, p.marca, COALESCE(p.unidad_medida, p.codigo_unimed) AS unidad_medida, p.codigo_barras, p.codigo_padre"
     Private Const ProdGrupo As String = "p.producto, p.categoria, p.linea, p.marca, p.unidad_medida, p.codigo_unimed, p.codigo_barras, p.codigo_padre"
@@ -91,8 +93,8 @@ Public Class ConsultasStock_BL
         Return Datos.Tabla("SELECT * FROM (SELECT k.fecha, k.idkardex, d.secuencia, al.almacen, m.movimiento_almacen, k.codigo_documento, " &
             "CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS guia, k.glosa, k.nombre AS razon_social, d.codigo_producto AS Codigo, " &
             "p.producto AS Producto, CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS Ingresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS Salidas, " &
-            "SUM(" & Signo & ") OVER (PARTITION BY k.idalmacen, d.codigo_producto ORDER BY k.fecha, k.idkardex, d.secuencia) AS saldo, " & costo & " AS Costo, " &
-            "CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad * " & costo & " ELSE 0 END AS cIngresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad * " & costo & " ELSE 0 END AS cSalidas, " &
+            "SUM(" & Signo & ") OVER (PARTITION BY k.idalmacen, d.codigo_producto ORDER BY k.fecha, k.idkardex, d.secuencia) AS saldo, " & costo & " / NULLIF(d.cantidad, 0) AS Costo, " &
+            "CASE WHEN k.tipo_movimiento = 'E' THEN " & costo & " ELSE 0 END AS cIngresos, CASE WHEN k.tipo_movimiento = 'S' THEN " & costo & " ELSE 0 END AS cSalidas, " &
             "k.idorden AS OC, k.idot AS OT, k.codigo_documento_factura || ' ' || COALESCE(k.numero_documento_factura, '') AS DocTributo, k.idtransaccion AS DocVenta, " &
             "ao.almacen AS AlmOrigen, ad.almacen AS AlmTrans FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN almacen al ON al.idalmacen = k.idalmacen " &
             "LEFT JOIN almacen ao ON ao.idalmacen = k.idalmacen_origen LEFT JOIN almacen ad ON ad.idalmacen = k.idalmacen_destino " &
@@ -117,10 +119,10 @@ Public Class ConsultasStock_BL
         Dim ini = "k.fecha < @d", per = "k.fecha >= @d"
         Return Datos.Tabla("SELECT d.codigo_producto, " & Prod & ", SUM(CASE WHEN " & ini & " THEN " & Signo & " ELSE 0 END) AS inicial, " &
             "SUM(CASE WHEN " & per & " AND k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END) AS entradas, SUM(CASE WHEN " & per & " AND k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END) AS salidas, " &
-            "SUM(" & Signo & ") AS stock_final, " & CostoProm & " AS costo_unitario, SUM(CASE WHEN " & ini & " THEN " & Signo & " * d.costo_movimiento ELSE 0 END) AS costo_inicial, " &
-            "SUM(CASE WHEN " & per & " AND k.tipo_movimiento = 'E' THEN d.cantidad * d.costo_movimiento ELSE 0 END) AS costo_entrada, " &
-            "SUM(CASE WHEN " & per & " AND k.tipo_movimiento = 'S' THEN d.cantidad * d.costo_movimiento ELSE 0 END) AS costo_salida, SUM(" & Signo & " * d.costo_movimiento) AS costo_final, " &
-            "SUM(" & Signo & " * d.costo_movimiento) AS costo_total FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
+            "SUM(" & Signo & ") AS stock_final, " & CostoProm & " AS costo_unitario, SUM(CASE WHEN " & ini & " THEN " & Valor & " ELSE 0 END) AS costo_inicial, " &
+            "SUM(CASE WHEN " & per & " AND k.tipo_movimiento = 'E' THEN d.costo_movimiento ELSE 0 END) AS costo_entrada, " &
+            "SUM(CASE WHEN " & per & " AND k.tipo_movimiento = 'S' THEN d.costo_movimiento ELSE 0 END) AS costo_salida, SUM(" & Valor & ") AS costo_final, " &
+            "SUM(" & Valor & ") AS costo_total FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
             "WHERE k.codigo_estado <> '05' AND k.fecha < @h AND (@a = 0 OR k.idalmacen = @a)" & Criterios(Codigo_Categoria, Codigo_Linea, Codigo_Marca, Filtro, TipoBusqueda) &
             " GROUP BY d.codigo_producto, " & ProdGrupo & " ORDER BY p.producto", "@a", Kardex_BL.Id(IdAlmacen), "@d", Kardex_BL.Fecha(Desde, Desde0).Date,
             "@h", Kardex_BL.Fecha(Hasta, Today).Date.AddDays(1), "@f", Texto(Filtro), "@cat", Texto(Codigo_Categoria), "@lin", Texto(Codigo_Linea), "@mar", Texto(Codigo_Marca))
@@ -149,7 +151,7 @@ Public Class ConsultasStock_BL
     ''' <summary>Purchase entries of the product with their unit and total cost.</summary>
     Public Shared Function costoPorProducto(ByVal Codigo_Producto As Object) As DataTable
         Return Datos.Tabla("SELECT k.fecha, al.almacen, CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS documento, d.codigo_producto, " &
-            "d.cantidad AS cantidad_compra, d.costo_movimiento AS costo_unitario_compra, d.cantidad * d.costo_movimiento AS costo_compra FROM kardex k " &
+            "d.cantidad AS cantidad_compra, d.costo_movimiento / NULLIF(d.cantidad, 0) AS costo_unitario_compra, d.costo_movimiento AS costo_compra FROM kardex k " &
             "JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN almacen al ON al.idalmacen = k.idalmacen WHERE k.codigo_estado <> '05' AND k.tipo_movimiento = 'E' " &
             "AND d.codigo_producto = @p ORDER BY k.fecha DESC", "@p", Texto(Codigo_Producto))
     End Function
@@ -214,7 +216,7 @@ Public Class ConsultasStock_BL
     End Function
 
     ''' <summary>Recalculates the product's exit costs in the warehouse from the first date on (weighted average of the entries,
-    ''' opening balance included): each exit takes the average cost at its moment. Returns True when it ran.</summary>
+    ''' opening balance included): each exit is valued at the average cost at its moment. Returns True when it ran.</summary>
     Public Shared Function Kardex_Producto_Recalculo(ByVal Codigo_Producto As Object, ByVal IdAlmacen As Object, ByVal Desde As Object, ByVal Hasta As Object) As Boolean
         Dim d0 = Kardex_BL.Fecha(Desde, Desde0).Date, h = Kardex_BL.Fecha(Hasta, Today).Date.AddDays(1)
         Using l As New Datos.Lote()
@@ -227,14 +229,14 @@ Public Class ConsultasStock_BL
                 Dim c = CDec(r("cantidad")), esEntrada = r("tipo_movimiento").ToString() = "E"
                 Dim prom = If(stock > 0, valor / stock, 0D), promD = If(stock > 0, valorD / stock, 0D)
                 If esEntrada Then
-                    Dim cu = CDec(r("costo_movimiento")), cud = CDec(r("costo_movimientod"))
+                    Dim cu = If(c = 0, 0D, CDec(r("costo_movimiento")) / c), cud = If(c = 0, 0D, CDec(r("costo_movimientod")) / c)
                     If cu = 0 Then cu = prom
                     If cud = 0 Then cud = promD
                     stock += c : valor += c * cu : valorD += c * cud
                 Else
                     If CDate(r("fecha")) >= d0 Then
                         l.Ejecutar("UPDATE detalle_kardex SET costo_movimiento = @c, costo_movimientod = @cd WHERE idkardex = @k AND secuencia = @s",
-                                   "@c", Math.Round(prom, 6), "@cd", Math.Round(promD, 6), "@k", r("idkardex"), "@s", r("secuencia"))
+                                   "@c", Math.Round(c * prom, 6), "@cd", Math.Round(c * promD, 6), "@k", r("idkardex"), "@s", r("secuencia"))
                     End If
                     stock -= c : valor -= c * prom : valorD -= c * promD
                     If stock <= 0 Then stock = 0 : valor = 0 : valorD = 0

@@ -53,7 +53,7 @@ Public Class Kardex_BL
     ''' <summary>Weighted average cost of the product's entries in the warehouse (in soles, or in dollars for moneda 002).</summary>
     Friend Shared Function Costo(Codigo_Producto As Object, IdAlmacen As Object, Optional Moneda As Object = Nothing) As Decimal
         Dim col = If(CStr(If(Moneda, "")) = "002", "d.costo_movimientod", "d.costo_movimiento")
-        Return CDec(Val(If(Datos.Escalar("SELECT SUM(d.cantidad * " & col & ") / NULLIF(SUM(d.cantidad), 0) " & Movs & " AND k.tipo_movimiento = 'E' " &
+        Return CDec(Val(If(Datos.Escalar("SELECT SUM(" & col & ") / NULLIF(SUM(d.cantidad), 0) " & Movs & " AND k.tipo_movimiento = 'E' " &
                                        "AND d.codigo_producto = @p AND (@a = 0 OR k.idalmacen = @a) AND " & col & " > 0", "@p", CStr(If(Codigo_Producto, "")), "@a", Id(IdAlmacen)), 0)))
     End Function
 
@@ -282,11 +282,11 @@ Public Class Kardex_BL
     ''' Filtro is given SQL over the document (alias a) and the line (d).</summary>
     Public Shared Function Listar_Movimientos(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT a.idkardex, a.idmovimiento, m.movimiento_almacen AS movimiento, a.tipo_movimiento, d.codigo_producto, p.producto, d.codigo_unimed AS unidad_medida, " &
-            "d.cantidad, d.cantidad * d.costo_movimiento AS costo_soles, d.cantidad * d.costo_movimientod AS costo_dolares, p.categoria, p.linea, p.sublinea, p.codigo_padre, " &
+            "d.cantidad, d.costo_movimiento AS costo_soles, d.costo_movimientod AS costo_dolares, p.categoria, p.linea, p.sublinea, p.codigo_padre, " &
             "a.tipo_cambio_almacen AS tipo_cambio, CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, al.almacen, " &
             "CASE WHEN a.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS entradas, CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS salidas, " &
-            "CASE WHEN a.tipo_movimiento = 'E' THEN d.cantidad * d.costo_movimiento ELSE 0 END AS costo_entrada, " &
-            "CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad * d.costo_movimiento ELSE 0 END AS costo_salida, ad.almacen AS almacen_destino, ao.almacen AS almacen_origen, " &
+            "CASE WHEN a.tipo_movimiento = 'E' THEN d.costo_movimiento ELSE 0 END AS costo_entrada, " &
+            "CASE WHEN a.tipo_movimiento = 'S' THEN d.costo_movimiento ELSE 0 END AS costo_salida, ad.almacen AS almacen_destino, ao.almacen AS almacen_origen, " &
             "a.fecha, a.numero_documento_factura AS referencia, a.glosa FROM kardex a INNER JOIN detalle_kardex d ON d.idkardex = a.idkardex " &
             "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen ad ON ad.idalmacen = a.idalmacen_destino " &
             "LEFT JOIN almacen ao ON ao.idalmacen = a.idalmacen_origen LEFT JOIN almacen_movimiento m ON m.idmovimiento = a.idmovimiento " &
@@ -419,8 +419,8 @@ Public Class Kardex_BL
     Public Shared Function traerDetallePorCliente(ByVal IdPersona As Object, ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT d.idkardex, d.secuencia, f.idalmacen, f.fecha AS fecha_emision, CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS documento, " &
             "CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS guia_remision, f.nombre AS persona, f.codigo_moneda, d.codigo_producto, p.producto, " &
-            "d.codigo_unimed, d.cantidad - d.cantidad_facturada - d.cantidad_devuelta AS cantidad, d.cantidad_devuelta, d.cantidad_facturada, d.precio_unitario, d.costo_movimiento AS costo_unit_soles, " &
-            "d.costo_movimientod AS costo_unit_dolares, 0 AS porc_descuento, d.importe_total FROM kardex f JOIN detalle_kardex d ON d.idkardex = f.idkardex " &
+            "d.codigo_unimed, d.cantidad - d.cantidad_facturada - d.cantidad_devuelta AS cantidad, d.cantidad_devuelta, d.cantidad_facturada, d.precio_unitario, d.costo_movimiento / NULLIF(d.cantidad, 0) AS costo_unit_soles, " &
+            "d.costo_movimientod / NULLIF(d.cantidad, 0) AS costo_unit_dolares, 0 AS porc_descuento, d.importe_total FROM kardex f JOIN detalle_kardex d ON d.idkardex = f.idkardex " &
             "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE f.idpersona = @p AND f.flag_consignacion = 'S' AND f.tipo_movimiento = 'S' AND f.codigo_estado <> '05'" &
             Datos.Filtro(Filtro) & " ORDER BY f.fecha, d.idkardex, d.secuencia", "@p", Id(IdPersona))
     End Function
@@ -492,16 +492,16 @@ Public Class Kardex_BL
 
     ''' <summary>Exits charged to the work order (kardex.idot), valued at their cost.</summary>
     Public Shared Function traerConsumosPorOT(ByVal IdOT As Object) As DataTable
-        Return Datos.Tabla("SELECT d.codigo_producto, p.producto, d.cantidad, d.costo_movimiento, d.cantidad * d.costo_movimiento AS importe, k.fecha, k.idkardex FROM kardex k " &
+        Return Datos.Tabla("SELECT d.codigo_producto, p.producto, d.cantidad, d.costo_movimiento / NULLIF(d.cantidad, 0) AS costo_movimiento, d.costo_movimiento AS importe, k.fecha, k.idkardex FROM kardex k " &
             "JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE k.idot = @ot AND k.tipo_movimiento = 'S' " &
             "AND k.codigo_estado <> '05' ORDER BY k.fecha", "@ot", Id(IdOT))
     End Function
 
-    ''' <summary>Copies the import's unit costs (TB: idkardex, codigo_producto, costo_unitario_soles, costo_unitario_dolares) onto the entry lines.</summary>
+    ''' <summary>Values the entry lines at the import's unit costs (TB: idkardex, codigo_producto, costo_unitario_soles, costo_unitario_dolares).</summary>
     Public Shared Function recalculaCostosPorImportacion(ByVal TB As DataTable, ByVal IdAuditoria As Object) As Boolean
         Using l As New Datos.Lote()
             For Each r As DataRow In TB.Rows
-                l.Ejecutar("UPDATE detalle_kardex SET costo_movimiento = @s, costo_movimientod = @d WHERE idkardex = @k AND codigo_producto = @p",
+                l.Ejecutar("UPDATE detalle_kardex SET costo_movimiento = @s * cantidad, costo_movimientod = @d * cantidad WHERE idkardex = @k AND codigo_producto = @p",
                            "@k", Id(r("idkardex")), "@p", CStr(r("codigo_producto")), "@s", CDec(Val(If(TB.Columns.Contains("costo_unitario_soles"), r("costo_unitario_soles"), 0).ToString())),
                            "@d", CDec(Val(If(TB.Columns.Contains("costo_unitario_dolares"), r("costo_unitario_dolares"), 0).ToString())))
             Next

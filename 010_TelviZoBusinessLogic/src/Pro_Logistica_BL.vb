@@ -8,7 +8,7 @@ Public Class Pro_Logistica_BL
     End Function
 
     ''' <summary>Recomputes the cost (costo_movimiento) of the warehouse's movements from the year on: entries raise the
-    ''' product's weighted average cost by their unit price, exits leave at the average cost of the moment.</summary>
+    ''' product's weighted average cost by their unit price, and each line is valued (its total) at the average cost of the moment.</summary>
     Public Shared Function Recalcular(ByVal IdAlmacen As Object, ByVal Anio As Object) As Boolean
         Dim desde = New Date(Math.Max(FilasCompras.Id(Anio), 1900), 1, 1)
         Using l As New Datos.Lote()
@@ -27,7 +27,7 @@ Public Class Pro_Logistica_BL
                     stock += cantidad
                 End If
                 If Not IsDBNull(r("fecha")) AndAlso CDate(r("fecha")) >= desde Then
-                    l.Ejecutar("UPDATE detalle_kardex SET costo_movimiento = @c WHERE idkardex = @k AND secuencia = @s", "@c", Math.Round(promedio, 6), "@k", r("idkardex"), "@s", r("secuencia"))
+                    l.Ejecutar("UPDATE detalle_kardex SET costo_movimiento = @c WHERE idkardex = @k AND secuencia = @s", "@c", Math.Round(promedio * cantidad, 6), "@k", r("idkardex"), "@s", r("secuencia"))
                 End If
             Next
             l.Confirmar()

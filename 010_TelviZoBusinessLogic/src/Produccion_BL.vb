@@ -130,7 +130,7 @@ Public Class Produccion_BL
         Dim dt = Datos.Tabla("SELECT o.idot, o.codigo_produccion, o.fecha_creacion, o.fecha_inicio, o.usuario_creacion, o.glosa AS obs, m.marca AS ""Marca"", e.estado AS ""Estado"", " &
             "(SELECT SUM(d.produccion) FROM orden_produccion_detalle d WHERE d.idot = o.idot) AS ""Unidades"", " &
             "COALESCE((SELECT SUM(s.cantidad * s.precio_unitario) FROM orden_produccion_servicio s WHERE s.idot = o.idot), 0) AS ""CostoServicios"", " &
-            "COALESCE((SELECT SUM(dk.cantidad * dk.costo_movimiento) FROM kardex k JOIN detalle_kardex dk ON dk.idkardex = k.idkardex WHERE k.idot = o.idot AND k.codigo_estado <> '05'), 0) AS ""CostoMaterial"", " &
+            "COALESCE((SELECT SUM(dk.costo_movimiento) FROM kardex k JOIN detalle_kardex dk ON dk.idkardex = k.idkardex WHERE k.idot = o.idot AND k.codigo_estado <> '05'), 0) AS ""CostoMaterial"", " &
             "CAST(0 AS numeric(18,2)) AS ""GastoFabril"", CAST(0 AS numeric(18,2)) AS ""Presupuesto"", CAST(0 AS numeric(18,2)) AS ""Ejecutado"", CAST(0 AS numeric(18,2)) AS ""DIF"" " &
             "FROM orden_produccion o LEFT JOIN marca m ON m.codigo_marca = o.codigo_marca LEFT JOIN estado e ON e.codigo_estado = o.codigo_estado " &
             "WHERE CAST(o.fecha_inicio AS date) BETWEEN CAST(@fi AS date) AND CAST(@ff AS date) ORDER BY o.idot", "@fi", CDate(FechaInicio), "@ff", CDate(FechaFin))
@@ -146,8 +146,8 @@ Public Class Produccion_BL
     Public Shared Function Presupuestado_Ejecutado_Textil(ByVal CodigoProducto As String) As DataTable
         Return Datos.Tabla("SELECT o.idot, o.idot AS ""OT"", d.codigo_producto, p.producto AS producto_terminado, d.produccion, o.codigo_estado, e.estado, k.idkardex, k.idalmacen, " &
             "a.almacen, k.fecha AS fecha_real, o.fecha_inicio AS fecha_presu, dk.codigo_producto AS ""descripcionMP"", p.producto AS ""descripcionPT"", " &
-            "CAST(0 AS numeric(18,4)) AS cantidad_presu, dk.cantidad AS cantidad_real, CAST(0 AS numeric(18,4)) AS costounit_presu, dk.costo_movimiento AS costounit_real, " &
-            "CAST(0 AS numeric(18,4)) AS costo_presu, dk.cantidad * dk.costo_movimiento AS costo_real, -(dk.cantidad * dk.costo_movimiento) AS ""Diferencia"" " &
+            "CAST(0 AS numeric(18,4)) AS cantidad_presu, dk.cantidad AS cantidad_real, CAST(0 AS numeric(18,4)) AS costounit_presu, dk.costo_movimiento / NULLIF(dk.cantidad, 0) AS costounit_real, " &
+            "CAST(0 AS numeric(18,4)) AS costo_presu, dk.costo_movimiento AS costo_real, -dk.costo_movimiento AS ""Diferencia"" " &
             "FROM orden_produccion o JOIN orden_produccion_detalle d ON d.idot = o.idot LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
             "LEFT JOIN kardex k ON k.idot = o.idot AND k.codigo_estado <> '05' LEFT JOIN detalle_kardex dk ON dk.idkardex = k.idkardex LEFT JOIN almacen a ON a.idalmacen = k.idalmacen " &
             "LEFT JOIN estado e ON e.codigo_estado = o.codigo_estado WHERE @c = '*' OR d.codigo_producto = @c ORDER BY o.idot", "@c", If(CodigoProducto, "*"))

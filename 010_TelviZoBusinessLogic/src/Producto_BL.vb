@@ -87,7 +87,8 @@ Public Class Producto_BL
     End Function
 
     ''' <summary>The products to pick for a movement or an order: of the supplier (its purchase codes or agreements; 0 any), with their stock in the
-    ''' warehouse (stock_fecha, disponible; only those with stock when Flag_Con_Stock is 'S'), last cost there and last purchase price (importe).</summary>
+    ''' warehouse (stock_fecha, disponible; only those with stock when Flag_Con_Stock is 'S'), last cost there, last purchase price (importe) and the
+    ''' supplier's purchase currency (codigo_moneda; none without a supplier, so a picker with no order takes any product).</summary>
     Public Shared Function Listar_Todos2(ByVal Filtro As Object, ByVal TipoBusqueda As Object, ByVal Codigo_Categoria As Object, ByVal Codigo_Linea As Object,
                                          ByVal FiltroGeneral As Object, ByVal IdProveedor As Object, ByVal IdAlmacen As Object, ByVal Flag_Con_Stock As Object) As DataTable
         Const Kardex As String = "FROM detalle_kardex d JOIN kardex k ON k.idkardex = d.idkardex WHERE d.codigo_producto = a.codigo_producto AND k.codigo_estado <> '05' AND (@alm = 0 OR k.idalmacen = @alm)"
@@ -96,7 +97,7 @@ Public Class Producto_BL
             "(SELECT MAX(d.costo_movimiento) " & Kardex & " AND d.idkardex = (SELECT MAX(d2.idkardex) FROM detalle_kardex d2 WHERE d2.codigo_producto = a.codigo_producto)) AS costo_movimiento, " &
             "COALESCE((SELECT MAX(c.precio_compra) FROM producto_compra c WHERE c.codigo_producto = a.codigo_producto AND (@prov = 0 OR c.idpersona = @prov)), 0) AS importe, " &
             "(SELECT MAX(m.abreviado) FROM producto_compra c JOIN moneda m ON m.codigo_moneda = c.codigo_moneda_compra WHERE c.codigo_producto = a.codigo_producto) AS moneda_abreviado, " &
-            "(SELECT MAX(c.codigo_moneda_compra) FROM producto_compra c WHERE c.codigo_producto = a.codigo_producto AND (@prov = 0 OR c.idpersona = @prov)) AS codigo_moneda, " &
+            "(SELECT MAX(c.codigo_moneda_compra) FROM producto_compra c WHERE c.codigo_producto = a.codigo_producto AND c.idpersona = @prov) AS codigo_moneda, " &
             "CASE WHEN EXISTS (SELECT 1 FROM acuerdo_proveedor_detalle ad JOIN acuerdo_proveedor ap ON ap.idacuerdo = ad.idacuerdo WHERE ad.codigo_producto = a.codigo_producto " &
             "AND ap.codigo_estado <> '05' AND (@prov = 0 OR ap.idproveedor = @prov)) THEN 'S' ELSE 'N' END AS flag_acuerdo FROM producto a ") &
             Busqueda(TipoBusqueda, Filtro) & Familia(Codigo_Categoria, Codigo_Linea) & Datos.Filtro(FiltroGeneral) &

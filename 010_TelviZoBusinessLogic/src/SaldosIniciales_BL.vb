@@ -30,8 +30,8 @@ Public Class SaldosIniciales_BL
             l.Ejecutar("DELETE FROM saldos_iniciales WHERE codigo_almacen = @alm AND anio = @a AND flag_automatico = 'S'", "@alm", CStr(Codigo_Almacen), "@a", Kardex_BL.Id(Anio))
             l.Ejecutar("INSERT INTO saldos_iniciales (codigo_almacen, anio, codigo_producto, fecha_inicial, cantidad, costo_mn, precio_mn, costo_me, precio_me, codigo_estado, flag_automatico) " &
                 "SELECT CAST(@alm AS varchar(20)), @a, d.codigo_producto, @f, SUM(" & "CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END), " &
-                "SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END * d.costo_movimiento), 0, " &
-                "SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END * d.costo_movimientod), 0, '01', 'S' " & Kardex_BL.Movs &
+                "SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -1 ELSE 1 END * d.costo_movimiento), 0, " &
+                "SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -1 ELSE 1 END * d.costo_movimientod), 0, '01', 'S' " & Kardex_BL.Movs &
                 " AND k.idalmacen = " & TomaInventario_BL.Almacen & " AND k.fecha < @f AND NOT EXISTS (SELECT 1 FROM saldos_iniciales s WHERE s.codigo_almacen = @alm AND s.anio = @a " &
                 "AND s.codigo_producto = d.codigo_producto) GROUP BY d.codigo_producto HAVING " & Kardex_BL.Stock & " <> 0", "@alm", CStr(Codigo_Almacen), "@almx", CStr(Codigo_Almacen), "@a", Kardex_BL.Id(Anio), "@f", f)
             l.Ejecutar("UPDATE saldos_iniciales SET precio_mn = costo_mn / cantidad, precio_me = costo_me / cantidad WHERE codigo_almacen = @alm AND anio = @a AND flag_automatico = 'S' " &

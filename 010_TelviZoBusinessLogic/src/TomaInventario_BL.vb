@@ -68,7 +68,7 @@ Public Class TomaInventario_BL
                         .Glosa = "AJUSTE POR TOMA DE INVENTARIO " & Kardex_BL.Id(Codigo_Inventario), .Detalles = New List(Of Kardex_BE.DetalleBE)}
                     For Each r In filas
                         BE.Detalles.Add(New Kardex_BE.DetalleBE With {.Codigo_Producto = r("codigo_producto"), .Codigo_UniMed = If(IsDBNull(r("codigo_unimed")), Nothing, r("codigo_unimed")),
-                                                                       .Cantidad = Math.Abs(CDec(r("diferencia"))), .Costo_Movimiento = Kardex_BL.Costo(r("codigo_producto"), idalmacen)})
+                                                                       .Cantidad = Math.Abs(CDec(r("diferencia"))), .Costo_Movimiento = Kardex_BL.Costo(r("codigo_producto"), idalmacen) * Math.Abs(CDec(r("diferencia")))})
                     Next
                     Dim idkardex = Kardex_BL.Grabar(l, BE)
                     If guia = 0 Then guia = idkardex

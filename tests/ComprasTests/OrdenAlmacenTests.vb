@@ -60,6 +60,8 @@ Public Class OrdenAlmacenTests
         Dim fila = Assert.Single(Producto_BL.Listar_Todos2("1000100001", eTipoBusqueda.Codigo, 0, 0, "", 2, 1, "N").Rows.Cast(Of DataRow))
         Assert.Equal("01", fila("codigo_moneda"))
         Assert.Equal(25D, CDec(fila("importe")))
+        ' With no supplier (a warehouse document's picker, which has no order's currency) the product has none to differ.
+        Assert.True(IsDBNull(Producto_BL.Listar_Todos2("1000100001", eTipoBusqueda.Codigo, 0, 0, "", 0, 1, "N").Rows(0)("codigo_moneda")))
     End Sub
 
 End Class

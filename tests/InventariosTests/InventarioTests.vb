@@ -27,7 +27,7 @@ Public Class InventarioTests
     <Fact>
     Public Sub Ingreso_y_salida_quedan_en_el_stock_y_el_kardex()
         Dim p As String = Nothing, a = Almacen(p)
-        Dim ingreso = Parte(a, True, p, 10, Now.AddMinutes(-1), 5)
+        Dim ingreso = Parte(a, True, p, 10, Now.AddMinutes(-1), 50)
         Dim salida = Parte(a, False, p, 4, Now)
         Assert.Equal(6D, Kardex_BL.buscarStock(p, a))
         Assert.Equal(6D, Saldo(a, p))
@@ -36,8 +36,11 @@ Public Class InventarioTests
         Assert.Equal("2", Almacen_BL.Obtener_Numero_Documento("E", a))
         Dim kardex = ConsultasStock_BL.Kardex_Producto(Today, Today, a, p, "01")
         Assert.Equal({10D, 6D}, kardex.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("saldo"))))
+        ' costo_movimiento is the line's total, as the warehouse screens write it: the kardex shows the unit cost and the entry's value.
+        Assert.Equal(5D, CDec(kardex.Rows(0)("Costo")))
+        Assert.Equal(50D, CDec(kardex.Rows(0)("cIngresos")))
         Assert.True(ConsultasStock_BL.Kardex_Producto_Recalculo(p, a, Today, Today))
-        Assert.Equal(5D, CDec(Kardex_BL.Listar_Todos_Detalles(salida, a).Rows(0)("costo_movimiento")))
+        Assert.Equal(20D, CDec(Kardex_BL.Listar_Todos_Detalles(salida, a).Rows(0)("costo_movimiento")))
         Assert.True(Kardex_BL.Anula(salida, 0, "008", a, 0))
         Assert.Equal(10D, Kardex_BL.buscarStock(p, a))
         Assert.Equal(10D, Saldo(a, p))

@@ -118,7 +118,7 @@ Public Class PantallasFTests
         Dim id = CInt(Ejecutar("INSERT INTO kardex (idalmacen, codigo_documento, numero_serie, numero_documento, fecha, idmovimiento, tipo_movimiento, glosa) " &
                                "VALUES (1, '001', 1, 5, @f, 1, 'E', 'PRUEBA') RETURNING idkardex", "@f", New Date(2001, 8, 3)))
         Try
-            Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, cantidad, costo_movimiento) VALUES (@id, 1, @c, 5, 2)", "@id", id, "@c", codigo)
+            Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, cantidad, costo_movimiento) VALUES (@id, 1, @c, 5, 10)", "@id", id, "@c", codigo)
             Using pantalla As New Movimientos
                 Consultar(pantalla, New Date(2001, 8, 1), New Date(2001, 8, 31), codigo, "btnActualizar")
                 Assert.Equal(id, CInt(Tabla(pantalla, "gcDocumentos").Rows.Cast(Of DataRow).Single()("idkardex")))
