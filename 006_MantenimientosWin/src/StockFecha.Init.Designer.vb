@@ -114,259 +114,259 @@ Partial Class StockFecha
         Me.Bar2.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir), New DevExpress.XtraBars.LinkPersistInfo(Me.btnActualizar), New DevExpress.XtraBars.LinkPersistInfo(Me.btnVerKardex), New DevExpress.XtraBars.LinkPersistInfo(Me.beProgreso), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExportar), New DevExpress.XtraBars.LinkPersistInfo(Me.BarLargeButtonItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.btnImprimir), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRecalcular), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem2), New DevExpress.XtraBars.LinkPersistInfo(Me.BarLargeButtonItem3)})
         Me.Bar2.Text = "Bar2"
         Me.btnSalir.Caption = "Salir"
-        Me.BarStaticItem1.Caption = "Static Item1"
+        Me.BarStaticItem1.Caption = " "
         Me.btnActualizar.Caption = "Actualizar"
         Me.btnVerKardex.Caption = "Ver Kardex"
-        Me.beProgreso.Caption = "be Progreso"
+        Me.beProgreso.Caption = " "
         Me.btnExportar.Caption = "Exportar"
-        Me.BarLargeButtonItem1.Caption = "Large Button Item1"
+        Me.BarLargeButtonItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         Me.btnImprimir.Caption = "Imprimir"
         Me.btnRecalcular.Caption = "Recalcular"
-        Me.BarButtonItem1.Caption = "Button Item1"
-        Me.BarButtonItem2.Caption = "Button Item2"
-        Me.BarLargeButtonItem3.Caption = "Large Button Item3"
-        Me.BarStaticItem2.Caption = "Static Item2"
+        Me.BarButtonItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        Me.BarButtonItem2.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        Me.BarLargeButtonItem3.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        Me.BarStaticItem2.Caption = " "
         Me.GridControl1.MainView = Me.GridView1
         Me.GridView1.GridControl = Me.GridControl1
         Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemCheckEdit1, Me.RepositoryItemMarqueeProgressBar1, Me.txt})
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn1, Me.GridColumn2, Me.colCantidad, Me.GridColumn4, Me.GridColumn5, Me.GridColumn6, Me.GridColumn7, Me.GridColumn8, Me.GridColumn9, Me.GridColumn10, Me.colTotalSeparado, Me.colDisponible, Me.ColCosto, Me.colCostoUnitario, Me.GridColumn19, Me.colCajas, Me.colBotellas, Me.colCostoUnitME, Me.colCostoME, Me.colAlmacen, Me.GridColumn3, Me.GridColumn11, Me.GridColumn12, Me.GridColumn13, Me.GridColumn14, Me.GridColumn16, Me.GridColumn17, Me.GridColumn18, Me.GridColumn20, Me.GridColumn21, Me.GridColumn15, Me.GridColumn22, Me.GridColumn23})
-        Me.GridColumn1.Caption = "Grid Column1"
+        Me.GridColumn1.Caption = "Código"
+        Me.GridColumn1.FieldName = "codigo_producto"
         Me.GridColumn1.Visible = True
         Me.GridColumn1.VisibleIndex = 0
-        Me.GridColumn2.Caption = "Grid Column2"
+        Me.GridColumn2.Caption = "Producto"
+        Me.GridColumn2.FieldName = "producto"
         Me.GridColumn2.Visible = True
         Me.GridColumn2.VisibleIndex = 1
         Me.colCantidad.Caption = "Cantidad"
-        Me.colCantidad.FieldName = "Cantidad"
+        Me.colCantidad.FieldName = "stock_fecha"
         Me.colCantidad.Visible = True
         Me.colCantidad.VisibleIndex = 2
-        Me.GridColumn4.Caption = "Grid Column4"
+        Me.GridColumn4.Caption = "U.M."
+        Me.GridColumn4.FieldName = "unidad_medida"
         Me.GridColumn4.Visible = True
         Me.GridColumn4.VisibleIndex = 3
-        Me.GridColumn5.Caption = "Grid Column5"
+        Me.GridColumn5.Caption = "Categoria"
+        Me.GridColumn5.FieldName = "categoria"
         Me.GridColumn5.Visible = True
         Me.GridColumn5.VisibleIndex = 4
-        Me.GridColumn6.Caption = "Grid Column6"
+        Me.GridColumn6.Caption = "Linea"
+        Me.GridColumn6.FieldName = "linea"
         Me.GridColumn6.Visible = True
         Me.GridColumn6.VisibleIndex = 5
-        Me.GridColumn7.Caption = "Grid Column7"
+        Me.GridColumn7.Caption = "Marca"
+        Me.GridColumn7.FieldName = "marca"
         Me.GridColumn7.Visible = True
         Me.GridColumn7.VisibleIndex = 6
-        Me.GridColumn8.Caption = "Grid Column8"
+        Me.GridColumn8.Caption = "Temporada"
+        Me.GridColumn8.FieldName = "temporada"
         Me.GridColumn8.Visible = True
         Me.GridColumn8.VisibleIndex = 7
-        Me.GridColumn9.Caption = "Grid Column9"
+        Me.GridColumn9.Caption = "Código de Barras"
+        Me.GridColumn9.FieldName = "codigo_barras"
         Me.GridColumn9.Visible = True
         Me.GridColumn9.VisibleIndex = 8
-        Me.GridColumn10.Caption = "Grid Column10"
+        Me.GridColumn10.Caption = "Dias Estancia"
+        Me.GridColumn10.FieldName = "estancia"
         Me.GridColumn10.Visible = True
         Me.GridColumn10.VisibleIndex = 9
         Me.colTotalSeparado.Caption = "Total Separado"
-        Me.colTotalSeparado.FieldName = "TotalSeparado"
+        Me.colTotalSeparado.FieldName = "total_separado"
         Me.colTotalSeparado.Visible = True
         Me.colTotalSeparado.VisibleIndex = 10
         Me.colDisponible.Caption = "Disponible"
-        Me.colDisponible.FieldName = "Disponible"
+        Me.colDisponible.FieldName = "disponible"
         Me.colDisponible.Visible = True
         Me.colDisponible.VisibleIndex = 11
         Me.ColCosto.Caption = "Costo"
-        Me.ColCosto.FieldName = "Costo"
+        Me.ColCosto.FieldName = "costo"
         Me.ColCosto.Visible = True
         Me.ColCosto.VisibleIndex = 12
         Me.colCostoUnitario.Caption = "Costo Unitario"
-        Me.colCostoUnitario.FieldName = "CostoUnitario"
+        Me.colCostoUnitario.FieldName = "costo_unitario"
         Me.colCostoUnitario.Visible = True
         Me.colCostoUnitario.VisibleIndex = 13
-        Me.GridColumn19.Caption = "Grid Column19"
-        Me.GridColumn19.Visible = True
-        Me.GridColumn19.VisibleIndex = 14
         Me.colCajas.Caption = "Cajas"
-        Me.colCajas.FieldName = "Cajas"
+        Me.colCajas.FieldName = "cajas"
         Me.colCajas.Visible = True
         Me.colCajas.VisibleIndex = 15
         Me.colBotellas.Caption = "Botellas"
-        Me.colBotellas.FieldName = "Botellas"
+        Me.colBotellas.FieldName = "botellas"
         Me.colBotellas.Visible = True
         Me.colBotellas.VisibleIndex = 16
         Me.colCostoUnitME.Caption = "Costo Unit ME"
-        Me.colCostoUnitME.FieldName = "CostoUnitME"
+        Me.colCostoUnitME.FieldName = "costo_unitario_me"
         Me.colCostoUnitME.Visible = True
         Me.colCostoUnitME.VisibleIndex = 17
         Me.colCostoME.Caption = "Costo ME"
-        Me.colCostoME.FieldName = "CostoME"
+        Me.colCostoME.FieldName = "costo_me"
         Me.colCostoME.Visible = True
         Me.colCostoME.VisibleIndex = 18
         Me.colAlmacen.Caption = "Almacen"
-        Me.colAlmacen.FieldName = "Almacen"
+        Me.colAlmacen.FieldName = "almacen"
         Me.colAlmacen.Visible = True
         Me.colAlmacen.VisibleIndex = 19
-        Me.GridColumn3.Caption = "Grid Column3"
+        Me.GridColumn3.Caption = "Código Padre"
+        Me.GridColumn3.FieldName = "codigo_padre"
         Me.GridColumn3.Visible = True
         Me.GridColumn3.VisibleIndex = 20
-        Me.GridColumn11.Caption = "Grid Column11"
+        Me.GridColumn11.Caption = "Coleccón"
+        Me.GridColumn11.FieldName = "coleccion"
         Me.GridColumn11.Visible = True
         Me.GridColumn11.VisibleIndex = 21
-        Me.GridColumn12.Caption = "Grid Column12"
+        Me.GridColumn12.Caption = "Tipo Prod."
+        Me.GridColumn12.FieldName = "tipo_producto"
         Me.GridColumn12.Visible = True
         Me.GridColumn12.VisibleIndex = 22
-        Me.GridColumn13.Caption = "Grid Column13"
+        Me.GridColumn13.Caption = "Origen"
+        Me.GridColumn13.FieldName = "origen"
         Me.GridColumn13.Visible = True
         Me.GridColumn13.VisibleIndex = 23
-        Me.GridColumn14.Caption = "Grid Column14"
+        Me.GridColumn14.Caption = "Días Estancia"
+        Me.GridColumn14.FieldName = "estancia"
         Me.GridColumn14.Visible = True
         Me.GridColumn14.VisibleIndex = 24
-        Me.GridColumn16.Caption = "Grid Column16"
+        Me.GridColumn16.Caption = "Color"
+        Me.GridColumn16.FieldName = "color"
         Me.GridColumn16.Visible = True
         Me.GridColumn16.VisibleIndex = 25
-        Me.GridColumn17.Caption = "Grid Column17"
+        Me.GridColumn17.Caption = "Subcategoria"
+        Me.GridColumn17.FieldName = "subcategoria"
         Me.GridColumn17.Visible = True
         Me.GridColumn17.VisibleIndex = 26
-        Me.GridColumn18.Caption = "Grid Column18"
+        Me.GridColumn18.Caption = "Material"
+        Me.GridColumn18.FieldName = "material"
         Me.GridColumn18.Visible = True
         Me.GridColumn18.VisibleIndex = 27
-        Me.GridColumn20.Caption = "Grid Column20"
-        Me.GridColumn20.Visible = True
-        Me.GridColumn20.VisibleIndex = 28
-        Me.GridColumn21.Caption = "Grid Column21"
-        Me.GridColumn21.Visible = True
-        Me.GridColumn21.VisibleIndex = 29
-        Me.GridColumn15.Caption = "Grid Column15"
+        Me.GridColumn15.Caption = "Talla"
+        Me.GridColumn15.FieldName = "talla"
         Me.GridColumn15.Visible = True
         Me.GridColumn15.VisibleIndex = 30
-        Me.GridColumn22.Caption = "Grid Column22"
-        Me.GridColumn22.Visible = True
-        Me.GridColumn22.VisibleIndex = 31
-        Me.GridColumn23.Caption = "Grid Column23"
-        Me.GridColumn23.Visible = True
-        Me.GridColumn23.VisibleIndex = 32
         Me.XtraTabControl1.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.XtraTabPage1, Me.XtraTabPage2})
-        Me.XtraTabPage1.Text = "Xtra Tab Page1"
-        Me.XtraTabPage2.Text = "Xtra Tab Page2"
-        Me.cmdSalir.Location = New System.Drawing.Point(12, 40)
+        Me.XtraTabPage1.Text = "CONSULTA"
+        Me.XtraTabPage2.Text = "GRAFICO"
+        Me.cmdSalir.Location = New System.Drawing.Point(-159, 288)
         Me.cmdSalir.Name = "cmdSalir"
-        Me.cmdSalir.Size = New System.Drawing.Size(240, 22)
+        Me.cmdSalir.Size = New System.Drawing.Size(75, 23)
         Me.cmdSalir.Text = "Salir"
-        Me.GroupControl1.Location = New System.Drawing.Point(272, 40)
+        Me.GroupControl1.Location = New System.Drawing.Point(2, 6)
         Me.GroupControl1.Name = "GroupControl1"
-        Me.GroupControl1.Size = New System.Drawing.Size(240, 22)
-        Me.cboTemporada.Location = New System.Drawing.Point(532, 40)
-        Me.cboTemporada.Name = "cboTemporada"
-        Me.cboTemporada.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl18.Location = New System.Drawing.Point(12, 70)
-        Me.LabelControl18.Name = "LabelControl18"
-        Me.LabelControl18.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl18.Text = "Label Control18"
-        Me.btnBuscar.Location = New System.Drawing.Point(272, 70)
-        Me.btnBuscar.Name = "btnBuscar"
-        Me.btnBuscar.Size = New System.Drawing.Size(240, 22)
-        Me.btnBuscar.Text = "Buscar"
-        Me.rgFiltro.Location = New System.Drawing.Point(532, 70)
-        Me.rgFiltro.Name = "rgFiltro"
-        Me.rgFiltro.Size = New System.Drawing.Size(240, 22)
-        Me.txtFlitro.Location = New System.Drawing.Point(12, 100)
-        Me.txtFlitro.Name = "txtFlitro"
-        Me.txtFlitro.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl9.Location = New System.Drawing.Point(272, 100)
-        Me.LabelControl9.Name = "LabelControl9"
-        Me.LabelControl9.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl9.Text = "Label Control9"
-        Me.LabelControl7.Location = New System.Drawing.Point(532, 100)
-        Me.LabelControl7.Name = "LabelControl7"
-        Me.LabelControl7.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl7.Text = "Label Control7"
-        Me.chGenerico.Location = New System.Drawing.Point(12, 130)
-        Me.chGenerico.Name = "chGenerico"
-        Me.chGenerico.Size = New System.Drawing.Size(240, 22)
-        Me.chGenerico.Text = "ch Generico"
-        Me.LabelControl5.Location = New System.Drawing.Point(272, 130)
-        Me.LabelControl5.Name = "LabelControl5"
-        Me.LabelControl5.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl5.Text = "Label Control5"
-        Me.deFecha.Location = New System.Drawing.Point(532, 130)
-        Me.deFecha.Name = "deFecha"
-        Me.deFecha.Size = New System.Drawing.Size(240, 22)
-        Me.cbMarca.Location = New System.Drawing.Point(12, 160)
-        Me.cbMarca.Name = "cbMarca"
-        Me.cbMarca.Size = New System.Drawing.Size(240, 22)
-        Me.cbLinea.Location = New System.Drawing.Point(272, 160)
-        Me.cbLinea.Name = "cbLinea"
-        Me.cbLinea.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl3.Location = New System.Drawing.Point(532, 160)
-        Me.LabelControl3.Name = "LabelControl3"
-        Me.LabelControl3.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl3.Text = "Label Control3"
-        Me.LabelControl1.Location = New System.Drawing.Point(12, 190)
-        Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl1.Text = "Label Control1"
-        Me.cbCategoria.Location = New System.Drawing.Point(272, 190)
+        Me.GroupControl1.ShowCaption = False
+        Me.GroupControl1.Size = New System.Drawing.Size(990, 110)
+        Me.LabelControl4.Location = New System.Drawing.Point(10, 8)
+        Me.LabelControl4.Text = "Categoria :"
+        Me.cbCategoria.Location = New System.Drawing.Point(90, 5)
         Me.cbCategoria.Name = "cbCategoria"
-        Me.cbCategoria.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl4.Location = New System.Drawing.Point(532, 190)
-        Me.LabelControl4.Name = "LabelControl4"
-        Me.LabelControl4.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl4.Text = "Label Control4"
-        Me.cbAlmacen.Location = New System.Drawing.Point(12, 220)
+        Me.cbCategoria.Properties.DisplayMember = "categoria"
+        Me.cbCategoria.Properties.ValueMember = "idcategoria"
+        Me.cbCategoria.Size = New System.Drawing.Size(200, 23)
+        Me.LabelControl1.Location = New System.Drawing.Point(10, 34)
+        Me.LabelControl1.Text = "Linea :"
+        Me.cbLinea.Location = New System.Drawing.Point(90, 31)
+        Me.cbLinea.Name = "cbLinea"
+        Me.cbLinea.Properties.DisplayMember = "linea"
+        Me.cbLinea.Properties.ValueMember = "idlinea"
+        Me.cbLinea.Size = New System.Drawing.Size(200, 23)
+        Me.LabelControl3.Location = New System.Drawing.Point(305, 8)
+        Me.LabelControl3.Text = "Marca :"
+        Me.cbMarca.Location = New System.Drawing.Point(385, 5)
+        Me.cbMarca.Name = "cbMarca"
+        Me.cbMarca.Properties.DisplayMember = "marca"
+        Me.cbMarca.Properties.ValueMember = "codigo_marca"
+        Me.cbMarca.Size = New System.Drawing.Size(200, 23)
+        Me.LabelControl18.Location = New System.Drawing.Point(305, 34)
+        Me.LabelControl18.Text = "Temporada :"
+        Me.cboTemporada.Location = New System.Drawing.Point(385, 31)
+        Me.cboTemporada.Name = "cboTemporada"
+        Me.cboTemporada.Size = New System.Drawing.Size(200, 23)
+        Me.LabelControl7.Location = New System.Drawing.Point(600, 8)
+        Me.LabelControl7.Text = "Almacén :"
+        Me.cbAlmacen.Location = New System.Drawing.Point(665, 5)
         Me.cbAlmacen.Name = "cbAlmacen"
-        Me.cbAlmacen.Size = New System.Drawing.Size(240, 22)
-        Me.chkStockCero.Location = New System.Drawing.Point(272, 220)
+        Me.cbAlmacen.Properties.DisplayMember = "almacen"
+        Me.cbAlmacen.Properties.ValueMember = "idalmacen"
+        Me.cbAlmacen.Size = New System.Drawing.Size(230, 23)
+        Me.LabelControl5.Location = New System.Drawing.Point(600, 34)
+        Me.LabelControl5.Text = "Fecha :"
+        Me.deFecha.Location = New System.Drawing.Point(665, 31)
+        Me.deFecha.Name = "deFecha"
+        Me.deFecha.Size = New System.Drawing.Size(120, 23)
+        Me.btnBuscar.Location = New System.Drawing.Point(905, 5)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(75, 23)
+        Me.btnBuscar.Text = "Buscar"
+        Me.LabelControl9.Location = New System.Drawing.Point(10, 60)
+        Me.LabelControl9.Text = "Filtrar por :"
+        Me.txtFlitro.Location = New System.Drawing.Point(90, 57)
+        Me.txtFlitro.Name = "txtFlitro"
+        Me.txtFlitro.Size = New System.Drawing.Size(372, 23)
+        Me.rgFiltro.Location = New System.Drawing.Point(468, 57)
+        Me.rgFiltro.Name = "rgFiltro"
+        Me.rgFiltro.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Código"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Descripción"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Código de Barras"), New DevExpress.XtraEditors.Controls.RadioGroupItem(Nothing, "Todos")})
+        Me.rgFiltro.Size = New System.Drawing.Size(512, 23)
+        Me.chGenerico.Location = New System.Drawing.Point(8, 84)
+        Me.chGenerico.Name = "chGenerico"
+        Me.chGenerico.Size = New System.Drawing.Size(170, 22)
+        Me.chGenerico.Text = "Agrupar por Generico"
+        Me.chkStockCero.Location = New System.Drawing.Point(190, 84)
         Me.chkStockCero.Name = "chkStockCero"
-        Me.chkStockCero.Size = New System.Drawing.Size(240, 22)
+        Me.chkStockCero.Size = New System.Drawing.Size(120, 22)
         Me.chkStockCero.Text = "Stock Cero"
-        Me.chkVerStockPorAlmacen.Location = New System.Drawing.Point(532, 220)
+        Me.chkVerStockPorAlmacen.Location = New System.Drawing.Point(320, 84)
         Me.chkVerStockPorAlmacen.Name = "chkVerStockPorAlmacen"
-        Me.chkVerStockPorAlmacen.Size = New System.Drawing.Size(240, 22)
+        Me.chkVerStockPorAlmacen.Size = New System.Drawing.Size(180, 22)
         Me.chkVerStockPorAlmacen.Text = "Ver Stock Por Almacen"
-        Me.chkAlmacenContable.Location = New System.Drawing.Point(12, 250)
+        Me.chkAlmacenContable.Location = New System.Drawing.Point(510, 84)
         Me.chkAlmacenContable.Name = "chkAlmacenContable"
-        Me.chkAlmacenContable.Size = New System.Drawing.Size(240, 22)
+        Me.chkAlmacenContable.Size = New System.Drawing.Size(160, 22)
         Me.chkAlmacenContable.Text = "Almacen Contable"
-        Me.chkSinConsignacion.Location = New System.Drawing.Point(272, 250)
+        Me.chkSinConsignacion.Location = New System.Drawing.Point(680, 84)
         Me.chkSinConsignacion.Name = "chkSinConsignacion"
-        Me.chkSinConsignacion.Size = New System.Drawing.Size(240, 22)
+        Me.chkSinConsignacion.Size = New System.Drawing.Size(160, 22)
         Me.chkSinConsignacion.Text = "Sin Consignacion"
-        Me.XtraTabControl1.Location = New System.Drawing.Point(12, 280)
+        Me.XtraTabControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.XtraTabControl1.Location = New System.Drawing.Point(0, 60)
         Me.XtraTabControl1.Name = "XtraTabControl1"
-        Me.XtraTabControl1.Size = New System.Drawing.Size(760, 300)
-        Me.GridControl1.Location = New System.Drawing.Point(12, 590)
+        Me.XtraTabControl1.Size = New System.Drawing.Size(1000, 560)
+        Me.GridControl1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GridControl1.Location = New System.Drawing.Point(2, 120)
         Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.Size = New System.Drawing.Size(760, 300)
-        Me.ccStock.Location = New System.Drawing.Point(12, 900)
+        Me.GridControl1.Size = New System.Drawing.Size(990, 405)
+        Me.ccStock.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ccStock.Name = "ccStock"
-        Me.ccStock.Size = New System.Drawing.Size(760, 300)
+        Me.GroupControl1.Controls.Add(Me.LabelControl4)
+        Me.GroupControl1.Controls.Add(Me.cbCategoria)
+        Me.GroupControl1.Controls.Add(Me.LabelControl1)
+        Me.GroupControl1.Controls.Add(Me.cbLinea)
+        Me.GroupControl1.Controls.Add(Me.LabelControl3)
+        Me.GroupControl1.Controls.Add(Me.cbMarca)
+        Me.GroupControl1.Controls.Add(Me.LabelControl18)
+        Me.GroupControl1.Controls.Add(Me.cboTemporada)
+        Me.GroupControl1.Controls.Add(Me.LabelControl7)
+        Me.GroupControl1.Controls.Add(Me.cbAlmacen)
+        Me.GroupControl1.Controls.Add(Me.LabelControl5)
+        Me.GroupControl1.Controls.Add(Me.deFecha)
+        Me.GroupControl1.Controls.Add(Me.btnBuscar)
+        Me.GroupControl1.Controls.Add(Me.LabelControl9)
+        Me.GroupControl1.Controls.Add(Me.txtFlitro)
+        Me.GroupControl1.Controls.Add(Me.rgFiltro)
+        Me.GroupControl1.Controls.Add(Me.chGenerico)
+        Me.GroupControl1.Controls.Add(Me.chkStockCero)
+        Me.GroupControl1.Controls.Add(Me.chkVerStockPorAlmacen)
+        Me.GroupControl1.Controls.Add(Me.chkAlmacenContable)
+        Me.GroupControl1.Controls.Add(Me.chkSinConsignacion)
+        Me.XtraTabPage1.Controls.Add(Me.GroupControl1)
+        Me.XtraTabPage1.Controls.Add(Me.GridControl1)
+        Me.XtraTabPage2.Controls.Add(Me.ccStock)
         Me.Controls.Add(Me.cmdSalir)
         Me.Controls.Add(Me.XtraTabControl1)
-        Me.Controls.Add(Me.GridControl1)
-        Me.Controls.Add(Me.GroupControl1)
-        Me.Controls.Add(Me.cboTemporada)
-        Me.Controls.Add(Me.LabelControl18)
-        Me.Controls.Add(Me.btnBuscar)
-        Me.Controls.Add(Me.rgFiltro)
-        Me.Controls.Add(Me.txtFlitro)
-        Me.Controls.Add(Me.LabelControl9)
-        Me.Controls.Add(Me.LabelControl7)
-        Me.Controls.Add(Me.chGenerico)
-        Me.Controls.Add(Me.LabelControl5)
-        Me.Controls.Add(Me.deFecha)
-        Me.Controls.Add(Me.cbMarca)
-        Me.Controls.Add(Me.cbLinea)
-        Me.Controls.Add(Me.LabelControl3)
-        Me.Controls.Add(Me.LabelControl1)
-        Me.Controls.Add(Me.cbCategoria)
-        Me.Controls.Add(Me.LabelControl4)
-        Me.Controls.Add(Me.ccStock)
-        Me.Controls.Add(Me.cbAlmacen)
-        Me.Controls.Add(Me.chkStockCero)
-        Me.Controls.Add(Me.chkVerStockPorAlmacen)
-        Me.Controls.Add(Me.chkAlmacenContable)
-        Me.Controls.Add(Me.chkSinConsignacion)
         Me.Controls.Add(Me.barDockControlTop)
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
-        Me.ClientSize = New System.Drawing.Size(784, 1250)
+        Me.ClientSize = New System.Drawing.Size(1000, 620)
         Me.Name = "StockFecha"
-        Me.Text = "Stock Fecha"
+        Me.Text = "Stock a la Fecha"
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

@@ -11,12 +11,14 @@ Public Class ConsultasStock_BL
     Private Const ProdGrupo As String = "p.producto, p.categoria, p.linea, p.marca, p.unidad_medida, p.codigo_unimed, p.codigo_barras, p.codigo_padre"
     Private Const Desde0 As Date = #1/1/1900#
 
+    ''' <summary>The value as text; a list (the ticked codes of a checked combo) as its codes joined by commas, blanks left out.</summary>
     Private Shared Function Texto(v As Object) As String
         If v Is Nothing OrElse IsDBNull(v) Then Return ""
+        If TypeOf v Is String() Then Return String.Join(",", CType(v, String()).Select(Function(x) Texto(x)).Where(Function(x) x <> ""))
         Return v.ToString().Trim()
     End Function
 
-    ''' <summary>Conditions on the product (alias p, line alias d): text searched by code or description, and the classification codes given.</summary>
+    ''' <summary>Conditions on the product (alias p, line alias d): text searched by code or description, and the classification codes given (any of a list).</summary>
     Private Shared Function Criterios(Codigo_Categoria As Object, Codigo_Linea As Object, Codigo_Marca As Object, Filtro As Object, TipoBusqueda As Object) As String
         Dim s = ""
         If Texto(Filtro) <> "" Then
@@ -26,9 +28,9 @@ Public Class ConsultasStock_BL
                 Case Else : s &= " AND (d.codigo_producto LIKE '%' || @f || '%' OR p.producto LIKE '%' || @f || '%')"
             End Select
         End If
-        If Texto(Codigo_Categoria) <> "" Then s &= " AND p.codigo_categoria = @cat"
-        If Texto(Codigo_Linea) <> "" Then s &= " AND p.codigo_linea = @lin"
-        If Texto(Codigo_Marca) <> "" Then s &= " AND p.codigo_marca = @mar"
+        If Texto(Codigo_Categoria) <> "" Then s &= " AND CAST(p.codigo_categoria AS varchar(20)) = ANY(string_to_array(@cat, ','))"
+        If Texto(Codigo_Linea) <> "" Then s &= " AND CAST(p.codigo_linea AS varchar(20)) = ANY(string_to_array(@lin, ','))"
+        If Texto(Codigo_Marca) <> "" Then s &= " AND CAST(p.codigo_marca AS varchar(20)) = ANY(string_to_array(@mar, ','))"
         Return s
     End Function
 

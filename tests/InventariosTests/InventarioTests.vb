@@ -63,7 +63,9 @@ Public Class InventarioTests
         Parte(a, False, p, 3, Now)
         Dim alaFecha = ConsultasStock_BL.StockFecha(a, "", "", "", "", p, eTipoBusqueda.Codigo, Today.AddDays(-1), "N", "", False, False)
         Assert.Equal(10D, CDec(alaFecha.Rows(0)("stock_fecha")))
-        Dim hoy = ConsultasStock_BL.Listar_Saldos_Almacen(a, "", Nothing, Nothing, Nothing, p, eTipoBusqueda.Codigo, False, "N", False, False)
+        ' Stock por criterios passes the ticked brands as a list: none ticked ({""}) filters nothing, a brand only its products.
+        Dim hoy = ConsultasStock_BL.Listar_Saldos_Almacen(a, "", Nothing, Nothing, New String() {""}, p, eTipoBusqueda.Codigo, False, "N", False, False)
+        Assert.Empty(ConsultasStock_BL.Listar_Saldos_Almacen(a, "", Nothing, Nothing, New String() {"998", "999"}, p, eTipoBusqueda.Codigo, False, "N", False, False).Rows)
         Assert.Equal(p, hoy.Rows(0)("codigo_producto"))
         Assert.Equal(7D, CDec(hoy.Rows(0)("saldo")))
         Assert.Empty(ConsultasStock_BL.StockFecha(a, "", "", "", "", p, eTipoBusqueda.Codigo, Today.AddDays(-6), "N", "", False, False).Rows)
