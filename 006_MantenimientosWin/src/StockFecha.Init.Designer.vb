@@ -312,6 +312,9 @@ Partial Class StockFecha
         Me.chkStockCero.Name = "chkStockCero"
         Me.chkStockCero.Size = New System.Drawing.Size(120, 22)
         Me.chkStockCero.Text = "Stock Cero"
+        Me.chkStockCero.Properties.ValueChecked = "S"
+        Me.chkStockCero.Properties.ValueUnchecked = "N"
+        Me.chkStockCero.EditValue = "N"
         Me.chkVerStockPorAlmacen.Location = New System.Drawing.Point(320, 84)
         Me.chkVerStockPorAlmacen.Name = "chkVerStockPorAlmacen"
         Me.chkVerStockPorAlmacen.Size = New System.Drawing.Size(180, 22)

@@ -34,18 +34,19 @@ Public Class ConsultasStock_BL
         Return s
     End Function
 
-    ''' <summary>Stock of each product (and warehouse, when PorAlmacen) at the end of the date: stock_fecha/saldo, average cost, value,
+    ''' <summary>Stock of each product (and warehouse, when PorAlmacen) at the end of the date: stock_fecha/saldo/stock, average cost, value,
     ''' quantity separated and available. Warehouse 0 means all; products without stock only when StockCero is S/True.</summary>
     Friend Shared Function Saldos(IdAlmacen As Object, Codigo_Categoria As Object, Codigo_Linea As Object, Codigo_Marca As Object, Filtro As Object, TipoBusqueda As Object,
                                   Fecha As Date, StockCero As Object, PorAlmacen As Boolean) As DataTable
         Dim alm = If(PorAlmacen, "k.idalmacen, al.almacen, ", "")
-        Dim sql = "SELECT " & alm & "d.codigo_producto, " & Prod & ", SUM(" & Signo & ") AS stock_fecha, SUM(" & Signo & ") AS saldo, " & CostoProm & " AS costo_unitario, " &
+        Dim sql = "SELECT " & alm & "d.codigo_producto, " & Prod & ", p.codigo_unimed, p.codigo_categoria AS idcategoria, SUM(" & Signo & ") AS stock_fecha, SUM(" & Signo & ") AS saldo, " &
+            "SUM(" & Signo & ") AS stock, " & CostoProm & " AS costo_unitario, " &
             "SUM(" & Signo & ") * " & CostoProm & " AS costo, COALESCE(MAX(s.separado), 0) AS total_separado, SUM(" & Signo & ") - COALESCE(MAX(s.separado), 0) AS disponible " &
             "FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN almacen al ON al.idalmacen = k.idalmacen LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
             "LEFT JOIN (SELECT b.codigo_producto, SUM(b.cantidad) AS separado FROM separacion_stock a JOIN separacion_stock_detalle b ON b.idseparacion = a.idseparacion " &
             "WHERE a.codigo_estado = '01' AND (@a = 0 OR a.idalmacen IS NULL OR a.idalmacen = @a) GROUP BY b.codigo_producto) s ON s.codigo_producto = d.codigo_producto " &
             "WHERE k.codigo_estado <> '05' AND k.fecha < @h AND (@a = 0 OR k.idalmacen = @a)" & Criterios(Codigo_Categoria, Codigo_Linea, Codigo_Marca, Filtro, TipoBusqueda) &
-            " GROUP BY " & alm & "d.codigo_producto, " & ProdGrupo
+            " GROUP BY " & alm & "d.codigo_producto, p.codigo_categoria, " & ProdGrupo
         Dim cero = Texto(StockCero)
         If Not (cero = "S" OrElse cero.ToLower() = "true") Then sql &= " HAVING SUM(" & Signo & ") <> 0"
         Return Datos.Tabla(sql & " ORDER BY " & alm & "p.producto, d.codigo_producto", "@a", Kardex_BL.Id(IdAlmacen), "@h", Fecha.Date.AddDays(1), "@f", Texto(Filtro),
