@@ -20,7 +20,8 @@ Public Class Ajuste
     Public Sub Actualizar()
         Try
             Dim TB As DataTable = TomaInventario_BL.Listar_Todos_Detalles(Id_Registro, Codigo_Almacen)
-            For Each r As DataRow In TB.Select("diferencia = 0")
+            ' Lines without a difference and lines already adjusted (their guide is kept) have nothing left to adjust.
+            For Each r As DataRow In TB.Select("diferencia = 0 OR codigo_guia_almacen IS NOT NULL")
                 TB.Rows.Remove(r)
             Next
             GridControl1.DataSource = TB

@@ -30,6 +30,7 @@ Public Class PantallasATests
 
                 pantalla.Generar(90, True, 5, 6)
                 Assert.Equal("1", pantalla.Tag)
+                Assert.Equal(0, DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Count)
                 pantalla.Generar(90, True, 5, 6)
             End Using
             ' Surplus: entry in the count's warehouse, exit from the adjustment one; shortage the other way round.
