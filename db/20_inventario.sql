@@ -165,13 +165,22 @@ INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abrevi
     (7, 'SALIDA POR CONSIGNACION', 'CONS-S', 'S', 8, 'N', 'N', 'S', 'N'),
     (8, 'INGRESO POR CONSIGNACION', 'CONS-I', 'E', 7, 'N', 'N', 'S', 'N'),
     (9, 'INGRESO POR DEVOLUCION DE VENTA', 'DEV-VTA', 'E', 0, 'N', 'N', 'N', 'N');
-SELECT setval(pg_get_serial_sequence('mb_demo.almacen_movimiento', 'idmovimiento'), 9);
+-- The movements of a transformation (Transformación): the exit of what is transformed, the entry of what it becomes
+INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abreviado, entrada_salida, idmovimiento_inverso, flag_valorizar, flag_transformaciones) VALUES
+    (10, 'TRANSFORMACION (SALIDA)', 'TRA-S', 'S', 11, 'N', 'S'), (11, 'TRANSFORMACION (INGRESO)', 'TRA-I', 'E', 10, 'S', 'S');
+SELECT setval(pg_get_serial_sequence('mb_demo.almacen_movimiento', 'idmovimiento'), 11);
 INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT a.idalmacen, m.idmovimiento FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
 -- The administrator may read, write and annul every movement in the demo warehouses (only user Q edits privileges on screen)
 INSERT INTO mb_demo.almacen_privilegio (idalmacen, codigo_usuario, idmovimiento, flag_r, flag_w, flag_d) SELECT a.idalmacen, 'ADMIN', m.idmovimiento, 'S', 'S', 'S' FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
 INSERT INTO mb_demo.almacen_empresa (idalmacen, idempresa) VALUES (1, 1), (2, 1);
 -- The warehouse requirement's document (the requirement lists show the documents with flag_requerimiento)
 INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, flag_requerimiento, flag_serie) VALUES ('RQ', 'REQUERIMIENTO', 'REQ', 'S', 'N');
+-- and its series in the demo branch, which the requirement screens ask for
+INSERT INTO mb_demo.documento_serie (codigo_documento, numero_serie, serie, idsucursal, idempresa, numero_actual, numero_items, abreviado, flag_predeterminado, tipo_impresion)
+    VALUES ('RQ', 1, 'RQ01', 1, 1, 0, 30, 'REQ', 'S', 'A4') ON CONFLICT DO NOTHING;
+-- The product finder of Transformación (eBusqueda_Nuevo.TODOS): every active product with its unit
+INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
+    (148, 'codigo_producto', 'producto', 'Productos', 'SELECT a.codigo_producto, a.producto, a.codigo_unimed FROM producto a WHERE a.codigo_estado = ''01''') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.tipo_cola (idtipocola, descripcion) VALUES (1, 'PEDIDOS'), (2, 'TRANSFERENCIAS'), (3, 'REPOSICIONES');
 INSERT INTO mb_demo.separacion_tipo (idseparacion_tipo, separacion_tipo) VALUES (1, 'RESERVA PARA CLIENTE'), (2, 'RESERVA PARA EVENTO'), (3, 'RESERVA PARA TIENDA');
 INSERT INTO mb_demo.tipo_localizacion (idtipo_localizacion, tipo_localizacion, nivel) VALUES (1, 'PAIS', 1), (2, 'DEPARTAMENTO', 2), (3, 'PROVINCIA', 3), (4, 'DISTRITO', 4);

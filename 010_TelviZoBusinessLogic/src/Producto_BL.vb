@@ -55,6 +55,16 @@ Public Class Producto_BL
         Return s
     End Function
 
+    ''' <summary>The condition that the column is one of the codes: one code, or those checked in a checked combo (an array); none when none is
+    ''' given. Their parameters (Nombre0, Nombre1 ...) are added to p.</summary>
+    Private Shared Function EnCodigos(Columna As String, Nombre As String, Codigos As Object, p As List(Of Object)) As String
+        Dim c = Array.FindAll(If(TryCast(Codigos, String()), {CStr(If(Codigos, ""))}), Function(m) Val(m) <> 0)
+        For i = 0 To c.Length - 1
+            p.AddRange({Nombre & i, CInt(Val(c(i)))})
+        Next
+        Return If(c.Length = 0, "", " AND " & Columna & " IN (" & String.Join(", ", Enumerable.Range(0, c.Length).Select(Function(i) Nombre & i)) & ")")
+    End Function
+
     Private Shared Function Parametros(ByVal Filtro As Object, ParamArray extra() As Object) As Object()
         Dim texto = CStr(If(Filtro, "")).Trim()
         Dim l As New List(Of Object)(New Object() {"@texto", texto, "@ini", texto & "%", "@como", "%" & texto.ToUpper() & "%"})
@@ -76,12 +86,8 @@ Public Class Producto_BL
             "ON i.iditem = x.iditem JOIN caracteristica k ON k.idcaracteristica = x.idcaracteristica WHERE x.codigo_producto = a.codigo_producto AND k.identificador = '" & c & "') AS " & c.ToLower()))
         sql = sql.Replace(" FROM producto a ", ", (SELECT f.usuario_comprador FROM familia_categoria f WHERE f.idcategoria = a.codigo_categoria) AS comprador, " & items & " FROM producto a ")
         ' one brand, or the brands checked in Man_Producto (their codes as an array)
-        Dim marcas = Array.FindAll(If(TryCast(Codigo_Marca, String()), {CStr(If(Codigo_Marca, ""))}), Function(m) Val(m) <> 0)
         Dim p As New List(Of Object)(Parametros(Filtro, "@cat", CInt(Val(If(Codigo_Categoria, 0))), "@lin", CInt(Val(If(Codigo_Linea, 0))), "@item", CInt(Val(If(IdItem, 0)))))
-        For i = 0 To marcas.Length - 1
-            p.AddRange({"@mar" & i, CInt(Val(marcas(i)))})
-        Next
-        If marcas.Length > 0 Then sql &= " AND a.codigo_marca IN (" & String.Join(", ", Enumerable.Range(0, marcas.Length).Select(Function(i) "@mar" & i)) & ")"
+        sql &= EnCodigos("a.codigo_marca", "@mar", Codigo_Marca, p)
         If CStr(If(IdItem, "")) <> "" AndAlso Val(IdItem) <> 0 Then sql &= " AND a.codigo_producto IN (SELECT x.codigo_producto FROM producto_caracteristica x WHERE x.iditem = @item)"
         Return Datos.Tabla(sql & " ORDER BY a.producto", p.ToArray())
     End Function
@@ -395,11 +401,12 @@ Public Class Producto_BL
 
     Public Shared Function TraerTopes(ByVal IdAlmacen As Object, ByVal Codigo_Categoria As Object, ByVal Codigo_Linea As Object, ByVal Codigo_Marca As Object, ByVal Filtro As Object) As DataTable
         Dim sql = "SELECT t.idalmacen, t.codigo_producto, a.producto, a.unidad_medida, a.categoria, a.linea, a.marca, t.minimo AS tope_minimo, t.maximo AS tope_maximo " &
-            "FROM producto_tope t JOIN producto a ON a.codigo_producto = t.codigo_producto WHERE (@alm = 0 OR t.idalmacen = @alm)" & Familia(Codigo_Categoria, Codigo_Linea)
-        If Val(If(Codigo_Marca, 0)) <> 0 Then sql &= " AND a.codigo_marca = @mar"
+            "FROM producto_tope t JOIN producto a ON a.codigo_producto = t.codigo_producto WHERE (@alm = 0 OR t.idalmacen = @alm)" & Familia(Codigo_Categoria, Nothing)
+        Dim p As New List(Of Object)({"@alm", CInt(Val(If(IdAlmacen, 0))), "@cat", CInt(Val(If(Codigo_Categoria, 0))), "@f", "%" & CStr(If(Filtro, "")).Trim().ToUpper() & "%"})
+        ' the lines and brands checked in Topes (their codes as arrays)
+        sql &= EnCodigos("a.codigo_linea", "@lin", Codigo_Linea, p) & EnCodigos("a.codigo_marca", "@mar", Codigo_Marca, p)
         If CStr(If(Filtro, "")).Trim() <> "" Then sql &= " AND (UPPER(a.producto) LIKE @f OR a.codigo_producto LIKE @f)"
-        Return Datos.Tabla(sql & " ORDER BY a.producto", "@alm", CInt(Val(If(IdAlmacen, 0))), "@cat", CInt(Val(If(Codigo_Categoria, 0))), "@lin", CInt(Val(If(Codigo_Linea, 0))),
-                           "@mar", CInt(Val(If(Codigo_Marca, 0))), "@f", "%" & CStr(If(Filtro, "")).Trim().ToUpper() & "%")
+        Return Datos.Tabla(sql & " ORDER BY a.producto", p.ToArray())
     End Function
 
     ''' <summary>The limits of the product in the warehouse (keys idalmacen, codigo_producto, minimo, maximo; empty when none).</summary>

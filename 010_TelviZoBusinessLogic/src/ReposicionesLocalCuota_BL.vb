@@ -1,8 +1,9 @@
 ''' <summary>Sales quotas of the stores by date (reposicion_local_cuota); listed through ReposicionesLocal_BL.Listar_Todos_Cuotas.</summary>
 Public Class ReposicionesLocalCuota_BL
 
+    ''' <summary>The quota (an empty entity, for a new one, when there is none).</summary>
     Public Shared Function Obtener(ByVal IdCuota As Integer) As ReposicionesLocalCuota_BE
-        Return Datos.Obtener(Of ReposicionesLocalCuota_BE)("SELECT * FROM reposicion_local_cuota WHERE idcuota = @id", "@id", IdCuota)
+        Return If(Datos.Obtener(Of ReposicionesLocalCuota_BE)("SELECT * FROM reposicion_local_cuota WHERE idcuota = @id", "@id", IdCuota), New ReposicionesLocalCuota_BE)
     End Function
 
     Public Shared Function Nuevo(ByVal BE As ReposicionesLocalCuota_BE) As Boolean

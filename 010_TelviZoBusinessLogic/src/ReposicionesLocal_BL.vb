@@ -91,8 +91,9 @@ Public Class ReposicionesLocal_BL
                               "@aud", Datos.Auditar(aud, "ANULACION"), "@id", CInt(IdLocal), "@e", CInt(Val(If(IdEmpresa, 0)))) > 0
     End Function
 
+    ''' <summary>The audit text of the screen's parts; an unset Char part (ChrW(0), as the screens declare them from "") is left empty.</summary>
     Private Shared Function Glosa(ParamArray partes() As Object) As String
-        Return String.Join(" | ", Array.ConvertAll(partes, Function(p) CStr(If(p, ""))))
+        Return String.Join(" | ", Array.ConvertAll(partes, Function(p) CStr(If(p, "")).Replace(ChrW(0), "")))
     End Function
 
 End Class

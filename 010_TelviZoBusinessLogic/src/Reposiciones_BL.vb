@@ -204,8 +204,9 @@ Public Class Reposiciones_BL
         Return True
     End Function
 
+    ''' <summary>The transfer types with the most lines a transfer of the type takes (NRO_ITEMS) and the days it stays due (dias_vencimiento).</summary>
     Public Shared Function Lista_CB_Tipo_Transferencias() As DataTable
-        Return Datos.Tabla("SELECT idtipo, tipo FROM reposicion_tipo ORDER BY idtipo")
+        Return Datos.Tabla("SELECT idtipo, tipo, nro_items AS NRO_ITEMS, dias_vencimiento FROM reposicion_tipo ORDER BY idtipo")
     End Function
 
     Public Shared Function Lista_CB_Tipo_Transferencias_ReporteAnalisis() As DataTable

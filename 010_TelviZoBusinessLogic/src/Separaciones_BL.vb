@@ -88,8 +88,12 @@ Public Class Separaciones_BL
                                                  "@id", CInt(Val(If(IdSeparacion, 0)))), New Separaciones_BE)
     End Function
 
+    ''' <summary>The lines of the separation, with the stock of each product in its warehouse (disponible, which the screen checks the quantities against).</summary>
     Public Function traerDetalleSeparacionesPorID(ByVal IdSeparacion As Object) As DataTable
-        Return Datos.Tabla(Lineas & " WHERE d.idseparacion = @id ORDER BY d.codigo_producto", "@id", CInt(Val(If(IdSeparacion, 0))))
+        Return Datos.Tabla(Lineas.Replace(" FROM separaciones_detalle d", ", COALESCE((SELECT SUM(CASE WHEN sk.tipo_movimiento = 'S' THEN -sd.cantidad ELSE sd.cantidad END) " &
+            "FROM kardex sk JOIN detalle_kardex sd ON sd.idkardex = sk.idkardex WHERE sk.codigo_estado <> '05' AND sd.codigo_producto = d.codigo_producto AND sk.idalmacen = " &
+            "(SELECT s.idalmacen FROM separaciones s WHERE s.idseparacion = d.idseparacion)), 0) AS disponible FROM separaciones_detalle d") &
+            " WHERE d.idseparacion = @id ORDER BY d.codigo_producto", "@id", CInt(Val(If(IdSeparacion, 0))))
     End Function
 
     ''' <summary>The lines still to dispatch of the person's separations in the warehouse.</summary>

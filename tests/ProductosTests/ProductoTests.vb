@@ -21,6 +21,10 @@ Public Class ProductoTests
         Dim fila = Producto_BL.Listar_Todos(codigo, eTipoBusqueda.Codigo, 1, 1, "a.codigo_estado='01'", True, "", False, True, 1).Rows(0)
         Assert.Equal({"ROPA", "PANTALONES", "JEANS", "TELVIZO", "UNIDAD"}, {fila("categoria"), fila("linea"), fila("sublinea"), fila("marca"), fila("unidad_medida")})
         Assert.True(IsDBNull(fila("stock_global")))
+        ' Máximos y Mínimos: a limit saved is listed, with the lines and brands its checked combos give (none ticked: {""}).
+        Assert.True(Producto_BL.nuevoTope(1, 2, 9, codigo))
+        Assert.Equal(9D, CDec(Producto_BL.TraerTopes(1, "", New String() {""}, New String() {""}, codigo).Rows(0)("tope_maximo")))
+        Assert.Equal(1, Producto_BL.TraerTopes(1, "", New String() {"1", "2"}, New String() {"1"}, codigo).Rows.Count)
         Assert.Equal("OK", Producto_BL.eliminar(codigo))
     End Sub
 

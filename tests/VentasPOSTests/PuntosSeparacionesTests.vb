@@ -30,6 +30,8 @@ Public Class PuntosSeparacionesTests
         Dim id = BL.nuevo(BE)
         Assert.Equal("SEPARACION PRUEBA", BL.traerSeparacionPoriD(id).GLOSA)
         Assert.Equal(3D, CDec(BL.traerDetalleSeparacionesPorID(id).Rows(0)("por_atender")))
+        ' The screen checks the quantities against the stock of the separation's warehouse (disponible).
+        Assert.Equal(Kardex_BL.buscarStock(Venta.Producto, 1), CDec(BL.traerDetalleSeparacionesPorID(id).Rows(0)("disponible")))
         Dim devolver As New Kardex_BE With {.Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Idseparacion = id, .Codigo_Producto = Venta.Producto, .Cantidad = 4}}}
         Assert.False(BL.devolucion(devolver))
         devolver.Detalles(0).Cantidad = 3
