@@ -42,4 +42,13 @@ Public Class ReposicionesTests
         Assert.Equal(CDec(r("soq")), CDec(Sugerido(tienda.IdLocal)("soq")))
     End Sub
 
+    ''' <summary>Local and Tipo save through ReposicionesLocal_BL with the audit parts their screens declare as Char from "" (ChrW(0)).</summary>
+    <Fact>
+    Public Sub Local_se_graba_con_las_partes_de_auditoria_vacias_de_su_pantalla()
+        Dim tienda = ReposicionesLocal_BL.Obtener_LocalxCodigo("001")
+        Dim nada As Char = ""
+        Assert.True(ReposicionesLocal_BL.Actualiza(tienda, nada, nada, nada, nada, nada, nada, nada))
+        Assert.Equal(tienda.Local, ReposicionesLocal_BL.Obtener_LocalxCodigo("001").Local)
+    End Sub
+
 End Class
