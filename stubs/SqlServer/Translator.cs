@@ -491,6 +491,13 @@ static class Translator
                     int c = Close(toks, j);
                     var args = SplitArgs(toks.GetRange(j + 1, c - j - 1));
                     var repl = Function(w, args);
+                    if (repl != null && repl.Count > 0 && repl[0].Text == "isnull_blank")
+                    {
+                        // ISNULL(x, '') = '': T-SQL converts the other '' to x's type too; as text it meets the text-number operators of db/00_tsql.sql ('' is 0).
+                        int op = NextIndex(toks, c), lit = NextIndex(toks, op);
+                        if (lit < toks.Count && (toks[op].IsSym("=") || toks[op].IsSym("<>") || toks[op].IsSym("!=")) && toks[lit].Kind == K.Str && toks[lit].Text == "")
+                        { o.AddRange(repl); o.AddRange(Join(" " + toks[op].Text + " CAST('' AS text)")); i = lit; continue; }
+                    }
                     if (repl != null) { o.AddRange(repl); i = c; continue; }
                 }
                 bool createTable = toks.FirstOrDefault(x => x.Kind != K.Ws)?.Is("CREATE") == true && toks.Any(x => x.Is("TABLE"));
