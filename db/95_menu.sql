@@ -392,7 +392,7 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (394, 'Man_ParametrosEdit', 381, 'Man_ParametrosEdit', 13, 5007),
 (3811, 'Clientes', 381, 'Clientes', 14, 5051),
 (395, 'Colas e Integración (RabbitMQ)', 0, NULL, 16, 5004),
-(396, '8', 395, 'BandejaColasPedidosValida', 1, 5004),
+(396, 'Bandeja Colas Pedidos Valida', 395, 'BandejaColasPedidosValida', 1, 5004),
 (397, 'Bandeja Colas Pedidos', 395, 'BandejaColasPedidos', 2, 5004),
 (398, 'Bandeja Colas Transferencia', 395, 'BandejaColasTransferencias', 3, 5004),
 (399, 'Bandeja Descarga Colas', 395, 'BandejaDescargaColas', 4, 5004),

@@ -10,6 +10,9 @@ dotnet build TelviZo.sln -nologo -v q -clp:ErrorsOnly || { echo "0 passed, 1 fai
 bash stubs/SqlServer/start.sh >/dev/null || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/RabbitMQ/start.sh || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/WhatsApp/start.sh >/dev/null || { echo "0 passed, 1 failed"; exit 1; }
+# What start.sh prepares for the program: the folders its settings name and the company's certificate.
+grep -o '/var/lib/telvizo/[^"]*' 006_MantenimientosWin/src/App.config | sort -u | xargs mkdir -p
+bash stubs/Certificado/crear.sh >/dev/null
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :91 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!
   export DISPLAY=:91; trap 'kill $xvfb' EXIT

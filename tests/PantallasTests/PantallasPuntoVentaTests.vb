@@ -81,7 +81,6 @@ Public Class PantallasPuntoVentaTests
             Assert.Equal("PEREZ GOMEZ JUAN", Ctl(pantalla, "DockPanel2").Text)
             Assert.Equal(4, Ctl(pantalla, "rgTipoNotaCredito").Properties.Items.Count)
             Dim lineas As DataTable = Ctl(pantalla, "GridControl1").DataSource
-            Console.WriteLine("DBG " & Ctl(pantalla, "busGeneral").TipoBusqueda.ToString() & " " & String.Join(",", lineas.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)))
             Assert.Equal(Venta.Producto, lineas.Rows(0)("codigo_producto"))
             Dim vista = Ctl(pantalla, "GridView2")
             vista.FocusedRowHandle = 0
