@@ -113,6 +113,9 @@ Partial Public Class Tran_Orden_Compra_Edit
                 chIncluyeIGV.EditValue = BE.Incluye_Impuesto
                 txtTitulo.EditValue = BE.titulo_uso
                 txtNroRef.EditValue = BE.referencia
+                ' After rgLocalExterior, whose change sets the area of a local or foreign order.
+                cboAreaTrabajo.Codigo = BE.area_trabajo
+                busUsuario.Codigo = BE.Solicitante
 
                 If BE.Codigo_Estado = "05" Then
                     Text = Text + " - Anulado"

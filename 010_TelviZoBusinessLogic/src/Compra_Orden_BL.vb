@@ -6,7 +6,8 @@ Imports System.Collections.Generic
 Public Class Compra_Orden_BL
 
     ' The columns the order trays bind (Tran_Orden_Compra, Tran_Orden_Compra_List, bandejaAprobacion*); am is the
-    ' creation movement of the order's audit trail (the filters use am.usuario).
+    ' creation movement of the order's audit trail (the filters use am.usuario); the order's area is the cost centre
+    ' its screen's finder (Centro_Costo) gives.
     Friend Const Lista As String = "SELECT a.idorden, a.numero_orden, a.codigo_documento, d.abreviado AS tipo_documento, " &
         "d.abreviado || '-' || CAST(a.numero_orden AS varchar(10)) AS documento, a.fecha_emision, a.fecha_entrega, a.fecha_vencimiento, a.titulo_uso, " &
         "at.descripcion AS area_trabajo, pr.proyecto, a.idproyecto, a.idpersona, p.persona, a.idauditoria, a.codigo_moneda, m.abreviado AS mon, m.moneda, a.tipo_cambio, " &
@@ -24,7 +25,7 @@ Public Class Compra_Orden_BL
         "(SELECT MIN(al.almacen) FROM compras_orden_detalle x JOIN almacen al ON al.idalmacen = x.idalmacen WHERE x.idorden = a.idorden) AS almacen " &
         "FROM compras_orden_cabecera a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN persona p ON p.idpersona = a.idpersona " &
         "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
-        "LEFT JOIN m_area_trabajo at ON at.area_trabajo = a.area_trabajo LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto " &
+        "LEFT JOIN centro_costo at ON CAST(at.idcc AS varchar(10)) = a.area_trabajo LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto " &
         "LEFT JOIN auditoria_movimiento am ON am.idauditoria = a.idauditoria AND am.secuencia = 1 WHERE 1 = 1"
 
     Friend Const Detalle As String = "SELECT b.idorden, b.secuencia, b.codigo_producto, b.descripcion_articulo AS producto, b.descripcion_articulo, b.marca, b.flag_inafecto, " &

@@ -24,6 +24,21 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
+    ''' <summary>Editar on a saved order shows its area (a cost centre) and requester, which Grabar asks for; the list shows the area's name.</summary>
+    <Fact>
+    Public Sub OrdenEditadaTraeAreaYSolicitante()
+        Dim orden As New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
+            .area_trabajo = "1", .Solicitante = "ADMIN", .Local_Exterior = "L", .Detalles = New List(Of Compra_Orden_BE.DetalleBE)}
+        Dim id = Compra_Orden_BL.Nuevo(orden, Nothing, Nothing)
+        Assert.Equal("CENTROS DE COSTO GENERALES", Compra_Orden_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idorden = " & id).Rows(0)("area_trabajo"))
+        Using pantalla As New Tran_Orden_Compra_Edit
+            pantalla.Id_Registro = id
+            pantalla.Show()
+            Assert.Equal("1", CStr(Ctl(pantalla, "cboAreaTrabajo").Codigo))
+            Assert.Equal("ADMIN", CStr(Ctl(pantalla, "busUsuario").Codigo))
+        End Using
+    End Sub
+
     ''' <summary>Parte de Entrada Directa > Generar Parte de Entrada: the order's pending line comes into the entry, in the
     ''' order's warehouse, each caption on its field's row.</summary>
     <Fact>
