@@ -18,7 +18,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.m_sucursales (
     telefono varchar(50), idempresa int, idalmacen int, idalmacen_consignacion int, idalmacen_merma int, idcanal int, idlista int, idprecio int,
     centro_costo varchar(20), codigo_marca int, idtipo_sucursal int, tipo_sucursal int, codigo_punto_emision int, codigo_anexo varchar(20),
     puerto_ticketera varchar(50), tipo_negocio varchar(50), flag_filtro_marca varchar(1) DEFAULT 'N', flag_factura_electronica varchar(1) DEFAULT '0',
-    flag_matricial varchar(1) DEFAULT 'N', flag_doc_asincrono varchar(1) DEFAULT 'N', flag_consignacion varchar(1) DEFAULT 'N',
+    flag_matricial varchar(1) DEFAULT '0', flag_doc_asincrono varchar(1) DEFAULT 'N', flag_consignacion varchar(1) DEFAULT 'N',
     metros_cuadrados numeric(18,2) DEFAULT 0, fecha_inicio timestamp, longitud_x numeric(18,8) DEFAULT 0, latitud_y numeric(18,8) DEFAULT 0,
     codigo_estado varchar(2) DEFAULT '01', idauditoria int DEFAULT 0);
 
@@ -132,8 +132,8 @@ INSERT INTO mb_demo.empresa (idempresa, empresa, abreviado, ruc, direccion, tele
 SELECT setval(pg_get_serial_sequence('mb_demo.empresa', 'idempresa'), 1);
 
 INSERT INTO mb_demo.m_sucursales (idsucursal, sucursal, abreviado, nombre_tienda, direccion1, telefono, idempresa, idalmacen, idcanal, idlista, idprecio,
-    centro_costo, codigo_marca, idtipo_sucursal, tipo_sucursal, codigo_punto_emision, fecha_inicio, codigo_estado) VALUES
-    (1, 'SEDE PRINCIPAL', 'PRINC', 'TIENDA PRINCIPAL', 'AV. PRINCIPAL 123, LIMA', '01-4445555', 1, 1, 1, 1, 1, '0101', 1, 1, 1, 1, '2020-01-01', '01');
+    centro_costo, codigo_marca, idtipo_sucursal, tipo_sucursal, codigo_punto_emision, fecha_inicio, codigo_estado, flag_factura_electronica) VALUES
+    (1, 'SEDE PRINCIPAL', 'PRINC', 'TIENDA PRINCIPAL', 'AV. PRINCIPAL 123, LIMA', '01-4445555', 1, 1, 1, 1, 1, '0101', 1, 1, 1, 1, '2020-01-01', '01', '1');
 SELECT setval(pg_get_serial_sequence('mb_demo.m_sucursales', 'idsucursal'), 1);
 INSERT INTO mb_demo.sucursales_ubicacion (idsucursal, ubigeo, idpais, iddepartamento, idprovincias, iddistrito, codigo) VALUES (1, '150101', '167', '15', '1501', '150101', '0000');
 
@@ -157,8 +157,8 @@ INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, dh, codig
     ('040', 'COMPROBANTE DE PERCEPCION', 'PER', 'D', '40', 'N', 'N', 'N', 'S', 'N', 'S', 'N', 'N', 'S', 'N', 'N', 'N'),
     ('033', 'GUIA INTERNA', 'GI', 'D', '00', 'N', 'N', 'S', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N'),
     ('035', 'LETRA POR COBRAR', 'LET', 'D', '00', 'N', 'N', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'S', 'N', 'N'),
-    ('067', 'BOLETA DE VENTA ELECTRONICA', 'BVE', 'D', '03', 'S', 'N', 'N', 'S', 'N', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
-    ('068', 'FACTURA ELECTRONICA', 'FVE', 'D', '01', 'S', 'N', 'N', 'S', 'N', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
+    ('067', 'FACTURA ELECTRONICA', 'FVE', 'D', '01', 'S', 'N', 'N', 'S', 'N', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
+    ('068', 'BOLETA DE VENTA ELECTRONICA', 'BVE', 'D', '03', 'S', 'N', 'N', 'S', 'N', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
     ('069', 'NOTA DE CREDITO ELECTRONICA', 'NCE', 'H', '07', 'S', 'N', 'N', 'S', 'S', 'S', 'S', 'N', 'N', 'N', 'N', 'N');
 
 INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, abreviado, flag_predeterminado) VALUES
@@ -170,7 +170,7 @@ INSERT INTO mb_demo.documento_serie (codigo_documento, numero_serie, serie, idsu
     ('001', 1, 'F001', 1, 1, 0, 30, 'FAC', 'S', 'A4'), ('003', 1, 'B001', 1, 1, 0, 30, 'BOL', 'S', 'A4'),
     ('005', 1, 'T001', 1, 1, 120, 30, 'GR', 'S', 'A4'), ('007', 1, 'F001', 1, 1, 0, 30, 'NC', 'S', 'A4'),
     ('033', 1, '001', 1, 1, 0, 30, 'GI', 'S', 'A4'), ('040', 1, 'P001', 1, 1, 0, 30, 'PER', 'S', 'A4'),
-    ('067', 1, 'B001', 1, 1, 0, 30, 'BVE', 'S', 'TICKET'), ('068', 1, 'F001', 1, 1, 0, 30, 'FVE', 'S', 'TICKET'), ('069', 1, 'FC01', 1, 1, 0, 30, 'NCE', 'S', 'TICKET');
+    ('067', 1, 'F001', 1, 1, 0, 30, 'FVE', 'S', 'TICKET'), ('068', 1, 'B001', 1, 1, 0, 30, 'BVE', 'S', 'TICKET'), ('069', 1, 'FC01', 1, 1, 0, 30, 'NCE', 'S', 'TICKET');
 
 INSERT INTO mb_demo.moneda (codigo_moneda, moneda, abreviado, moneda_reporte) VALUES ('01', 'SOLES', 'S/', 'SOLES'), ('02', 'DOLARES AMERICANOS', 'US$', 'DOLARES');
 

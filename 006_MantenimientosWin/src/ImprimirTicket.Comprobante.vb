@@ -15,7 +15,7 @@ Namespace Global.SPM
         ''' <summary>The DigestValue of the signed XML of the sale document Idtransaccion ("" if there is none).</summary>
         Public Function getValorResumen(ByVal Idtransaccion As Object, Optional ByVal Conexion As String = "") As String
             Dim cab = TelviZo.BusinessLogic.Documento_Transaccion_BL.Obtener_Cabecera(Idtransaccion)
-            Dim xml As String = XmlFirmado(Idtransaccion, "", CInt(cab.Numero_Serie), CLng(cab.Numero_Documento))
+            Dim xml As String = XmlFirmado(Idtransaccion, Prefijo(cab), CInt(cab.Numero_Serie), CLng(cab.Numero_Documento))
             If xml Is Nothing Then Return ""
             Dim doc As New System.Xml.XmlDocument()
             doc.Load(xml)
@@ -25,12 +25,13 @@ Namespace Global.SPM
 
         ''' <summary>
         ''' Writes to Ruta the QR image of the document whose number names the file (e.g.
-        ''' ...\F001-0000045.bmp), built by SPM.GenerarXML.fnHash from its signed XML.
+        ''' ...\F001-0000045.bmp or, with the document's abbreviation, FVE001-0000045.bmp), built by SPM.GenerarXML.fnHash
+        ''' from its signed XML, whose number takes the letters of the document's series.
         ''' </summary>
         Public Sub getSetImage(ByVal Idtransaccion As Object, ByVal Ruta As String, Optional ByVal Conexion As String = "")
             Dim m As Match = Regex.Match(Path.GetFileNameWithoutExtension(Ruta.Replace("\", "/")), "^([A-Za-z]*)(\d+)-(\d+)$")
             If Not m.Success Then Throw New ArgumentException("La ruta no nombra un comprobante: " & Ruta)
-            Dim xml As String = XmlFirmado(Idtransaccion, m.Groups(1).Value, CInt(m.Groups(2).Value), CLng(m.Groups(3).Value))
+            Dim xml As String = XmlFirmado(Idtransaccion, Prefijo(TelviZo.BusinessLogic.Documento_Transaccion_BL.Obtener_Cabecera_Light(Idtransaccion)), CInt(m.Groups(2).Value), CLng(m.Groups(3).Value))
             If xml Is Nothing Then Throw New FileNotFoundException("No existe el XML firmado del comprobante " & m.Value)
             Using imagen As System.Drawing.Image = New GenerarXML().fnHash(xml, Path.GetFileName(xml))
                 ' Saved through a stream, so the path's backslashes are read as the program's other file calls read them.
@@ -41,6 +42,12 @@ Namespace Global.SPM
                 End If
             End Using
         End Sub
+
+        ''' <summary>The letters of the document's series (documento_serie.serie: F001 gives "F", FC01 "FC"; "" when it has none).</summary>
+        Private Shared Function Prefijo(ByVal cab As TelviZo.BusinessEntities.Documento_Transaccion_BE) As String
+            Dim series As DataTable = TelviZo.BusinessLogic.Documento_Serie_BL.Lista_CB(cab.Codigo_Documento, "a.numero_serie = " & CInt(cab.Numero_Serie), 0)
+            Return If(series.Rows.Count = 0, "", Regex.Match(If(series.Rows(0)("serie").ToString(), ""), "^[A-Za-z]*").Value)
+        End Function
 
         ''' <summary>The sale's signed XML: the one in the XML folder, else the one SPM makes now from the sale (Nothing when it can't).</summary>
         Private Shared Function XmlFirmado(ByVal Idtransaccion As Object, ByVal Prefijo As String, ByVal Serie As Integer, ByVal Numero As Long) As String
@@ -63,7 +70,7 @@ Namespace Global.SPM
             Dim tipo As String = If(doc IsNot Nothing AndAlso Not String.IsNullOrEmpty(doc.Codigo_Tributario), doc.Codigo_Tributario, Right(cab.Codigo_Documento, 2))
             If Prefijo = "" Then Prefijo = If(tipo = "01", "F", "B")
             Dim ruc As String = ConfigurationManager.AppSettings("ruc_empresa")
-            Dim numeroSunat As String = Prefijo & Format(Serie, "000") & "-" & Numero
+            Dim numeroSunat As String = Prefijo & Right(Format(Serie, "000"), Math.Max(4 - Prefijo.Length, 1)) & "-" & Numero
             Dim nombre As String = ruc & "-" & tipo & "-" & numeroSunat
             Dim identidad As String = If(cab.Identidad, "")
             Dim tipoIdentidad As String = If(String.IsNullOrEmpty(cab.Tipo_Identidad_Sunat), If(identidad.Length = 11, "6", If(identidad.Length = 8, "1", "0")), cab.Tipo_Identidad_Sunat)

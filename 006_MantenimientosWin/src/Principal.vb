@@ -136,6 +136,8 @@ Public Class Principal
                 pantalla.TBValesXAplicarTemporada = New DataTable
                 pantalla.BEParametrosPuntos = New ParametrosPuntos_BL().traerParametros()
                 pantalla.TBFormaPagoVenta = New FormaPagoComercial_BL().Listar_Todos()
+                pantalla.TBLiquidaciones = New Liquidaciones_BL().traerProductosVigentes(ConfigurationManager.AppSettings("idsucursal"))
+                pantalla.TBPromociones = New MotorPromociones_BL().TraerCampaniasVigentes()
             Case "InventarioEdit"
                 Return Elegir(pantalla, Busqueda.TomasInventario, True)
             Case "Tran_Cuentas_x_Cobrar_DetalleDoc"

@@ -36,7 +36,7 @@ Partial Public Class SucursalesEdit
             cbMarca.EditValue = BE.codigo_marca
             chkMarca.EditValue = If(BE.flag_filtro_marca, "N")
             chkCPE.Checked = (BE.flag_factura_electronica = "1")
-            chkTermica.Checked = (BE.flag_matricial = "N")
+            chkTermica.Checked = (BE.flag_matricial = "0")
             cbTipoSucursal.EditValue = BE.idtipo_sucursal
             chkConsignacion.EditValue = If(BE.FLAG_CONSIGNACION, "N")
             cbAlmacenConsignacion.EditValue = BE.IDALMACEN_CONSIGNACION
@@ -94,7 +94,7 @@ Partial Public Class SucursalesEdit
             BE.codigo_marca = Val(CStr(cbMarca.EditValue))
             BE.flag_filtro_marca = chkMarca.EditValue
             BE.flag_factura_electronica = If(chkCPE.Checked, "1", "0")
-            BE.flag_matricial = If(chkTermica.Checked, "N", "S")
+            BE.flag_matricial = If(chkTermica.Checked, "0", "1")
             BE.idtipo_sucursal = Val(CStr(cbTipoSucursal.EditValue))
             BE.FLAG_CONSIGNACION = chkConsignacion.EditValue
             BE.IDALMACEN_CONSIGNACION = Val(CStr(cbAlmacenConsignacion.EditValue))

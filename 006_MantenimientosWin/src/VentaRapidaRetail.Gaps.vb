@@ -2,10 +2,12 @@ Imports TelviZo.BusinessEntities
 ' The test cbConvenios_EditValueChanged hands to CantidadTickes.Any.
 Partial Public Class VentaRapidaRetail
 
-    ''' <summary>The customer the sale starts with (codigo_auxiliar_pos) gets its tickets of the promotions, as Bus_Cliente gives a chosen one's.</summary>
-    Private Sub CargarCantidadTickes(sender As Object, e As EventArgs) Handles MyBase.Load
+    ''' <summary>The customer the sale starts with (codigo_auxiliar_pos) gets its tickets of the promotions, as Bus_Cliente gives a chosen one's,
+    ''' before Load is raised: the Load handler's Cargar_Datos sets cbConvenios, whose handler reads them.</summary>
+    Protected Overrides Sub OnLoad(e As EventArgs)
         CantidadTickes = New TelviZo.BusinessLogic.MotorPromociones_BL().TraerCantidadTickets(System.Configuration.ConfigurationManager.AppSettings("idempresa"),
             System.Configuration.ConfigurationManager.AppSettings("idsucursal"), Val(System.Configuration.ConfigurationManager.AppSettings("codigo_auxiliar_pos")))
+        MyBase.OnLoad(e)
     End Sub
 
     ''' <summary>True when the entry is the chosen agreement and its tickets reached the maximum.</summary>

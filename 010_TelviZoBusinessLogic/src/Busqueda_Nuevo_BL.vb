@@ -20,7 +20,9 @@ Public Class Busqueda_Nuevo_BL
         Dim sql = "SELECT * FROM (" & CStr(r.Rows(0)("consulta")) & ") a WHERE 1 = 1" & Datos.Filtro(Filtro)
         Dim texto = If(Cadena, "").Trim()
         If texto <> "" Then
-            sql &= " AND (UPPER(CAST(a." & CStr(r.Rows(0)("displaymember")) & " AS varchar(250))) LIKE @t OR CAST(a." & CStr(r.Rows(0)("valuemember")) & " AS varchar(250)) LIKE @t)"
+            ' A person is found by the document number too (busqueda_persona.numero_identidad: DNI, RUC).
+            sql &= " AND (UPPER(CAST(a." & CStr(r.Rows(0)("displaymember")) & " AS varchar(250))) LIKE @t OR CAST(a." & CStr(r.Rows(0)("valuemember")) & " AS varchar(250)) LIKE @t" &
+                If(CStr(r.Rows(0)("consulta")).Contains("busqueda_persona"), " OR a.numero_identidad LIKE @t)", ")")
         End If
         sql &= " ORDER BY 2"
         If Not Flag_Masivo Then sql &= " LIMIT 500"

@@ -43,7 +43,8 @@ Public Class DocumentoVenta_BL
         "CAST(0 AS numeric(18,4)) AS proc_descuento_3, CAST(0 AS numeric(18,4)) AS descuento_3, CAST('' AS varchar(250)) AS glosa_descuento_3, 0 AS idmotor_4, " &
         "CAST(0 AS numeric(18,4)) AS proc_descuento_4, CAST(0 AS numeric(18,4)) AS descuento_4, CAST('' AS varchar(250)) AS glosa_descuento_4, 0 AS idmotor_2DO, " &
         "CAST(0 AS numeric(18,4)) AS proc_descuento_2DO, CAST(0 AS numeric(18,4)) AS proc_descuento_2DO_Motor, CAST(0 AS numeric(18,4)) AS descuento_2DO, " &
-        "CAST('' AS varchar(250)) AS glosa_descuento_2DO " &
+        "CAST('' AS varchar(250)) AS glosa_descuento_2DO, CAST('' AS varchar(2)) AS PRO_GRUPO, CAST(0 AS numeric(18,4)) AS P_GRUPO, 0 AS idmotor_GRUPO, " &
+        "CAST(0 AS numeric(18,4)) AS proc_descuento_GRUPO, CAST(0 AS numeric(18,4)) AS descuento_GRUPO, CAST('' AS varchar(250)) AS glosa_descuento_GRUPO " &
         "FROM detalle_documento d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto"
 
     Friend Const Movimientos As String = "SELECT m.idtransaccion, m.idtransaccion AS codigo_movimiento_caja, m.secuencia_movimiento, m.secuencia_movimiento AS movimiento, m.fecha, m.codigo_forma_pagoventa, f.forma_pagoventa, " &

@@ -14,6 +14,14 @@ Public Class Liquidaciones_BL
                   "WHERE idliquidacion = @id", "@id", CInt(Val(If(IdLiquidacion, 0)))), New Liquidaciones_BE)
     End Function
 
+    ''' <summary>The clearance prices in force today at the branch (the quick sale's TBLiquidaciones): the products of each period not annulled
+    ''' (liquidacion_producto) at their price or discount, with the period's abbreviation for the line's gloss.</summary>
+    Public Function traerProductosVigentes(ByVal IdSucursal As Object) As DataTable
+        Return Datos.Tabla("SELECT p.codigo_producto, p.idsucursal, p.precio, p.porc_descuento, a.abreviado, a.idliquidacion FROM liquidacion_producto p " &
+            "JOIN liquidacion_consignacion a ON a.idliquidacion = p.idliquidacion WHERE p.idsucursal = @s AND a.codigo_estado <> '05' " &
+            "AND @dia BETWEEN CAST(a.fecha_inicio AS date) AND CAST(a.fecha_fin AS date)", "@s", CInt(Val(If(IdSucursal, 0))), "@dia", Date.Today)
+    End Function
+
     ''' <summary>Inserts the period (numbered after the company's last one); returns its id.</summary>
     Public Function nuevo(ByVal BE As Liquidaciones_BE) As Integer
         BE.idauditoria = Datos.Auditar(0, "CREACION")

@@ -318,6 +318,13 @@ Public Class MotorPromociones_BL
                            "@dia", Date.Today, "@emp", Id(IdEmpresa), "@suc", Id(IdSucursal))
     End Function
 
+    ''' <summary>The campaigns in force under which a sale records its discounts (the quick sale's TBPromociones, detalle_documento_descuento):
+    ''' idcampania and the kind of discount each takes (flag_vale, flag_puntos, flag_dscto_preferencial).</summary>
+    Public Function TraerCampaniasVigentes() As DataTable
+        Return Datos.Tabla("SELECT idcampania, campania, flag_vale, flag_puntos, flag_dscto_preferencial FROM campania_venta WHERE codigo_estado = '01' " &
+                           "AND @dia BETWEEN fecha_inicio AND fecha_fin ORDER BY idcampania", "@dia", Date.Today)
+    End Function
+
     ''' <summary>The combos of the promotions in force at the branch.</summary>
     Public Function TraerDetalleCombos(ByVal IdEmpresa As Object, ByVal IdSucursal As Object) As DataTable
         Return Datos.Tabla("SELECT m.idmotor AS IDMOTOR, m.descripcion AS DESCRIPCION, c.secuencia AS SECUENCIA, c.codigo_producto1 AS CODIGO_PRODUCTO1, c.codigo_producto2 AS CODIGO_PRODUCTO2, " &

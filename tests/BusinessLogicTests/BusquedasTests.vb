@@ -89,4 +89,11 @@ Public Class BusquedasTests
         Assert.True(fallas.Count = 0, fallas.Count & " fallas:" & vbLf & String.Join(vbLf, fallas))
     End Sub
 
+    ''' <summary>The POS customer finder (persons, customers only, as the quick sale's Cliente gives it) finds a customer by the document number typed.</summary>
+    <Fact>
+    Public Sub Cliente_se_encuentra_por_su_numero_de_documento()
+        Dim tabla = Busqueda_Nuevo_BL.Listar("20601234565", "a.tipo_persona=1", General.eBusqueda_Nuevo.LISTADO_PERSONAS, False, False)
+        Assert.Equal(15, CInt(tabla.Rows.Cast(Of DataRow).Single()("idpersona")))
+    End Sub
+
 End Class

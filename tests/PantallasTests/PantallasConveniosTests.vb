@@ -21,4 +21,24 @@ Public Class PantallasConveniosTests
         End Using
     End Sub
 
+    ''' <summary>The quick sale opens with no error (its promotion tickets are there before its load sets the Convenio) and, with a line
+    ''' in the sale, a Convenio chosen prices the line again against the clearances and campaigns the menu hands it.</summary>
+    <Theory>
+    <InlineData("VentaRapidaRetail")>
+    <InlineData("VentaRapidaRetailEC")>
+    Public Sub Venta_abre_sin_error_y_toma_un_convenio_con_una_linea(ByVal formulario As String)
+        Dim errores = Function() Application.OpenForms.Cast(Of Form).Count(Function(f) f.Text = "Error")
+        Dim antes = errores()
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = formulario))
+            Assert.Equal(antes, errores())
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            Ctl(pantalla, "cbConvenios").EditValue = 1
+            Application.DoEvents()
+            Assert.Equal(antes, errores())
+            Assert.Equal(1, CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & Venta.Producto & "'").Length)
+        End Using
+    End Sub
+
 End Class
