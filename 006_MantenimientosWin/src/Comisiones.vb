@@ -113,6 +113,10 @@ Public Class Comisiones
 
                     End If
                 Next
+            Else
+                ' Other businesses count units: the total that keeps a row, and the commission of the units sold cash.
+                TB.Columns.Add("total_cajas", GetType(Decimal), "cantidad_total")
+                TB.Columns.Add("importe_comision", GetType(Decimal), "cantidad_contado * comision")
             End If
 
             TB.AcceptChanges()

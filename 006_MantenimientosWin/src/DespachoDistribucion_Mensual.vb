@@ -236,7 +236,7 @@ Public Class DespachoDistribucion_Mensual
                     Dim hugo As Decimal = IIf(IsDBNull(tabla_kimball3.Compute("sum(stock_final)", "")), 0, tabla_kimball3.Compute("sum(stock_final)", ""))
 
                     Dim total As Decimal = diurno + nocturno + tercero + hugo
-                    Dim total2 As Decimal = tabla2.Compute("sum(stock_final)", "")
+                    Dim total2 As Decimal = IIf(IsDBNull(tabla2.Compute("sum(stock_final)", "")), 0, tabla2.Compute("sum(stock_final)", ""))
 
                     miDataTable.Rows(5).Item(i + 1) = total 'stock producto terminado unidades Prenda Sólida + Prenda Estampada.
                     miDataTable.Rows(6).Item(i + 1) = total2

@@ -56,69 +56,67 @@ Partial Class EStaCuentaCliente
         Me.GridControl1.MainView = Me.GridView2
         Me.GridView2.GridControl = Me.GridControl1
         Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemCheckEdit1, Me.check})
-        Me.GroupControl1.Location = New System.Drawing.Point(12, 40)
+        Me.GroupControl1.Location = New System.Drawing.Point(0, 40)
         Me.GroupControl1.Name = "GroupControl1"
-        Me.GroupControl1.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl1.Location = New System.Drawing.Point(272, 40)
+        Me.GroupControl1.ShowCaption = False
+        Me.GroupControl1.Size = New System.Drawing.Size(784, 64)
+        Me.GroupControl1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
+        Me.LabelControl1.Location = New System.Drawing.Point(12, 10)
         Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl1.Text = "Label Control1"
-        Me.LabelControl4.Location = New System.Drawing.Point(532, 40)
-        Me.LabelControl4.Name = "LabelControl4"
-        Me.LabelControl4.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl4.Text = "Label Control4"
-        Me.cmdSalir.Location = New System.Drawing.Point(12, 70)
-        Me.cmdSalir.Name = "cmdSalir"
-        Me.cmdSalir.Size = New System.Drawing.Size(240, 22)
-        Me.cmdSalir.Text = "Salir"
-        Me.LabelControl6.Location = New System.Drawing.Point(272, 70)
-        Me.LabelControl6.Name = "LabelControl6"
-        Me.LabelControl6.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl6.Text = "Label Control6"
-        Me.LabelControl5.Location = New System.Drawing.Point(532, 70)
-        Me.LabelControl5.Name = "LabelControl5"
-        Me.LabelControl5.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl5.Text = "Label Control5"
-        Me.deFechaFin.Location = New System.Drawing.Point(12, 100)
-        Me.deFechaFin.Name = "deFechaFin"
-        Me.deFechaFin.Size = New System.Drawing.Size(240, 22)
-        Me.deFechaInicio.Location = New System.Drawing.Point(272, 100)
+        Me.LabelControl1.Size = New System.Drawing.Size(50, 22)
+        Me.LabelControl1.Text = "Desde:"
+        Me.deFechaInicio.Location = New System.Drawing.Point(62, 8)
         Me.deFechaInicio.Name = "deFechaInicio"
-        Me.deFechaInicio.Size = New System.Drawing.Size(240, 22)
-        Me.cboClientes.Location = New System.Drawing.Point(532, 100)
-        Me.cboClientes.Name = "cboClientes"
-        Me.cboClientes.Size = New System.Drawing.Size(240, 22)
-        Me.cbCaja.Location = New System.Drawing.Point(12, 130)
+        Me.deFechaInicio.Size = New System.Drawing.Size(110, 22)
+        Me.LabelControl4.Location = New System.Drawing.Point(184, 10)
+        Me.LabelControl4.Name = "LabelControl4"
+        Me.LabelControl4.Size = New System.Drawing.Size(50, 22)
+        Me.LabelControl4.Text = "Hasta:"
+        Me.deFechaFin.Location = New System.Drawing.Point(234, 8)
+        Me.deFechaFin.Name = "deFechaFin"
+        Me.deFechaFin.Size = New System.Drawing.Size(110, 22)
+        Me.LabelControl5.Location = New System.Drawing.Point(360, 10)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(50, 22)
+        Me.LabelControl5.Text = "Caja:"
+        Me.cbCaja.Location = New System.Drawing.Point(410, 8)
         Me.cbCaja.Name = "cbCaja"
         Me.cbCaja.Properties.ValueMember = "indice"
         Me.cbCaja.Properties.DisplayMember = "descripcion"
         Me.cbCaja.Size = New System.Drawing.Size(240, 22)
-        Me.chkPendientes.Location = New System.Drawing.Point(272, 130)
+        Me.LabelControl6.Location = New System.Drawing.Point(12, 38)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Size = New System.Drawing.Size(50, 22)
+        Me.LabelControl6.Text = "Cliente:"
+        Me.cboClientes.Location = New System.Drawing.Point(62, 36)
+        Me.cboClientes.Name = "cboClientes"
+        Me.cboClientes.Size = New System.Drawing.Size(440, 22)
+        Me.cboClientes.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Clientes
+        Me.chkPendientes.Location = New System.Drawing.Point(520, 36)
         Me.chkPendientes.Name = "chkPendientes"
-        Me.chkPendientes.Size = New System.Drawing.Size(240, 22)
+        Me.chkPendientes.Size = New System.Drawing.Size(130, 22)
         Me.chkPendientes.Text = "Pendientes"
-        Me.GridControl1.Location = New System.Drawing.Point(12, 160)
+        Me.GroupControl1.Controls.AddRange(New System.Windows.Forms.Control() {Me.LabelControl1, Me.deFechaInicio, Me.LabelControl4, Me.deFechaFin, Me.LabelControl5, Me.cbCaja,
+            Me.LabelControl6, Me.cboClientes, Me.chkPendientes})
+        Me.cmdSalir.Location = New System.Drawing.Point(-239, 370)
+        Me.cmdSalir.Name = "cmdSalir"
+        Me.cmdSalir.Size = New System.Drawing.Size(75, 23)
+        Me.cmdSalir.Text = "Salir"
+        Me.CancelButton = Me.cmdSalir
+        Me.GridControl1.Location = New System.Drawing.Point(0, 106)
         Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.Size = New System.Drawing.Size(760, 300)
+        Me.GridControl1.Size = New System.Drawing.Size(784, 404)
+        Me.GridControl1.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
         Me.Controls.Add(Me.GroupControl1)
-        Me.Controls.Add(Me.LabelControl1)
-        Me.Controls.Add(Me.LabelControl4)
         Me.Controls.Add(Me.cmdSalir)
         Me.Controls.Add(Me.GridControl1)
-        Me.Controls.Add(Me.LabelControl6)
-        Me.Controls.Add(Me.LabelControl5)
-        Me.Controls.Add(Me.deFechaFin)
-        Me.Controls.Add(Me.deFechaInicio)
-        Me.Controls.Add(Me.cboClientes)
-        Me.Controls.Add(Me.cbCaja)
-        Me.Controls.Add(Me.chkPendientes)
         Me.Controls.Add(Me.barDockControlTop)
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         Me.ClientSize = New System.Drawing.Size(784, 510)
         Me.Name = "EStaCuentaCliente"
-        Me.Text = "ESta Cuenta Cliente"
+        Me.Text = "Estado de Cuenta Cliente"
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

@@ -54,25 +54,25 @@ Partial Public Class IngresoProductos
 
 #Region "Buscadores"
 
-    Private Sub busGeneral_Actualizado(ByVal Valor As String)
-        If busAlmacen.Codigo <> "" Then
-            If busAlmacen.TipoBusqueda = General.eBusqueda_Nuevo.ProductosenAlmacen Then
+    Private Sub busGeneral_Actualizado(ByVal Valor As String) Handles busGeneral.Actualizado
+        If busGeneral.Codigo <> "" Then
+            If busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.ProductosenAlmacen Then
 
-                busProducto(busAlmacen.Codigo)
+                busProducto(busGeneral.Codigo)
 
-            ElseIf busAlmacen.TipoBusqueda = General.eBusqueda_Nuevo.Productos_BuscadorGeneral Then
-                busProducto(busAlmacen.Codigo)
+            ElseIf busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Productos_BuscadorGeneral Then
+                busProducto(busGeneral.Codigo)
             End If
         Else
-            If busAlmacen.TipoBusqueda = General.eBusqueda_Nuevo.ProductosenAlmacen Then
-                busAlmacen.TipoBusqueda = General.eBusqueda_Nuevo.Productos_BuscadorGeneral
+            If busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.ProductosenAlmacen Then
+                busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Productos_BuscadorGeneral
             End If
         End If
 
-        busAlmacen.TipoBusqueda = General.eBusqueda_Nuevo.ProductosenAlmacen
+        busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.ProductosenAlmacen
 
-        busAlmacen.Codigo = Nothing
-        busAlmacen.Focus()
+        busGeneral.Codigo = Nothing
+        busGeneral.Focus()
 
     End Sub
 
@@ -107,6 +107,7 @@ Partial Public Class IngresoProductos
 
         Validar_PtoVta()
 
+        busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.ProductosenAlmacen
         busGeneral.Focus()
 
     End Sub

@@ -48,6 +48,10 @@ Partial Public Class SalidaProductos
         Eliminar()
     End Sub
 
+    Private Sub busGeneral_Actualizado(ByVal Valor As String) Handles busGeneral.Actualizado
+        If busGeneral.Codigo <> "" Then busProducto(busGeneral.Codigo)
+    End Sub
+
     Private Sub Tran_SalidaProductos_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown
     End Sub
 

@@ -37,6 +37,7 @@ Partial Public Class SalidaProductos
 
         BEPtoVenta = Parametro_Punto_Venta_BL.Obtener(False)
         Codigo_Almacen_PtoVta = BEPtoVenta.Codigo_Almacen
+        busAlmacen.Codigo = Codigo_Almacen_PtoVta
         Nombre_Tienda_PtoVta = BEPtoVenta.Nombre_Tienda
         Razon_Social_PtoVta = BEPtoVenta.Razon_Social
         RUC_PtoVta = BEPtoVenta.RUC
@@ -274,6 +275,7 @@ Partial Public Class SalidaProductos
 
     Public Function GrabarKardex() As Boolean
 
+        BE.Codigo_Almacen = busAlmacen.Codigo
         BE.Codigo_Documento = Doc_Part_Sal_PtoVta
         BE.Fecha = deFecha.EditValue
         BE.Glosa = txtComentario.EditValue
@@ -296,6 +298,7 @@ Partial Public Class SalidaProductos
             contador = contador + 1
             ' Secuencia runs from 1 to n in table order and does not depend on codigo_detalle.
             ListaD.Secuencia = contador
+            ListaD.Codigo_Movimiento = busMovimiento.Codigo
             ListaD.Fecha = BE.Fecha
             ListaD.Codigo_UniMed = dr("codigo_unimed")
 

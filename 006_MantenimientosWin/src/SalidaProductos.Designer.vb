@@ -561,7 +561,7 @@ Partial Class SalidaProductos
         Me.DockPanel1.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Default
         Me.DockPanel1.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Default
         Me.DockPanel1.Controls.Add(Me.DockPanel1_Container)
-        Me.DockPanel1.Dock = DevExpress.XtraBars.Docking.DockingStyle.Bottom
+        Me.DockPanel1.Dock = DevExpress.XtraBars.Docking.DockingStyle.Left
         Me.DockPanel1.DockVertical = DevExpress.Utils.DefaultBoolean.[Default]
         Me.DockPanel1.ID = New System.Guid("a8c8ccab-628b-4645-bfb7-202616357e00")
         InitializeComponentPart2()

@@ -72,14 +72,14 @@ Public Class ConsultasStock_BL
             If Val(a) > 0 Then ids.Add(CInt(Val(a)).ToString())
         Next
         If ids.Count = 0 Then ids.Add("0")
-        Return Datos.Tabla("SELECT k.idalmacen, d.codigo_producto, SUM(" & Signo & ") AS stock_fecha FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
+        Return Datos.Tabla("SELECT k.idalmacen, d.codigo_producto, SUM(" & Signo & ") AS stock_final FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
                            "WHERE k.codigo_estado <> '05' AND k.fecha < @h AND k.idalmacen IN (" & String.Join(",", ids) & ") GROUP BY k.idalmacen, d.codigo_producto " &
                            "HAVING SUM(" & Signo & ") <> 0", "@h", Kardex_BL.Fecha(Fecha, Today).Date.AddDays(1))
     End Function
 
     ''' <summary>Stock at the date of the warehouse's products (codigo_producto, stock_fecha); Codigo "*" means every product.</summary>
     Public Shared Function stockAlafechaSP(ByVal IdEmpresa As Object, ByVal IdAlmacen As Object, ByVal Fecha As Object, ByVal Codigo_Producto As Object) As DataTable
-        Return Datos.Tabla("SELECT k.idalmacen, d.codigo_producto, SUM(" & Signo & ") AS stock_fecha FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
+        Return Datos.Tabla("SELECT k.idalmacen, d.codigo_producto, SUM(" & Signo & ") AS stock_final FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
                            "WHERE k.codigo_estado <> '05' AND k.fecha < @h AND (@a = 0 OR k.idalmacen = @a) AND (@e = 0 OR k.idempresa = @e) AND (@p = '*' OR d.codigo_producto = @p) " &
                            "GROUP BY k.idalmacen, d.codigo_producto", "@h", Kardex_BL.Fecha(Fecha, Today).Date.AddDays(1), "@a", Kardex_BL.Id(IdAlmacen),
                            "@e", Kardex_BL.Id(IdEmpresa), "@p", If(Texto(Codigo_Producto) = "", "*", Texto(Codigo_Producto)))

@@ -93,9 +93,9 @@ Public Class ConsultasVentasCaja_BL
             "a.motivo_anulacion AS ""Motivo Anulacion"", " & Sg & "a.importe_total AS ""Total"", " & Sg & "COALESCE(l.cantidad, 0) AS ""Cant."", " & Sg & "a.importe_afecto AS ""Afecto"", " &
             Sg & "a.importe_inafecto AS ""Inafecto"", " & Sg & "a.importe_impuesto AS ""Impuesto"", a.tipo_cambio AS ""T.C."", " &
             "CASE WHEN a.flag_docmanual = 'S' THEN 'N' ELSE 'S' END AS ""Ticket"", a.flag_venta_personal AS ""Vta.Per."", " & Sg & "a.importe_acuenta AS ""ACuenta"", " &
-            "g.codigo_gift, CASE WHEN a.importe_acuenta > 0 AND a.importe_acuenta < a.importe_total THEN 'S' ELSE 'N' END AS flag_adelanto" & cols.ToString() &
+            "g.codigo_gift, CASE WHEN a.importe_acuenta > 0 AND a.importe_acuenta < a.importe_total THEN 'S' ELSE 'N' END AS flag_adelanto, a.idpersona AS codigo_auxiliar" & cols.ToString() &
             " FROM cabecera_documento a LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN moneda mo ON mo.codigo_moneda = a.codigo_moneda " &
-            "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado LEFT JOIN persona v ON v.idpersona = a.idvendedor " &
+            "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado LEFT JOIN (SELECT codigo_vendedor, vendedor AS persona FROM vendedor) v ON v.codigo_vendedor = a.idvendedor " &
             "LEFT JOIN (SELECT idtransaccion, SUM(cantidad) AS cantidad FROM detalle_documento GROUP BY idtransaccion) l ON l.idtransaccion = a.idtransaccion " &
             "LEFT JOIN (SELECT idtransaccion, MAX(gift_card) AS codigo_gift" & pagos.ToString() & " FROM movimiento_caja_venta GROUP BY idtransaccion) g ON g.idtransaccion = a.idtransaccion" &
             donde & " ORDER BY a.fecha_documento, a.codigo_movimiento_caja", par.ToArray()), "Ticket", "Vta.Per.")
@@ -103,8 +103,9 @@ Public Class ConsultasVentasCaja_BL
 
     ''' <summary>Lines sold of the brand (0: all) between the dates and hours ("HH:mm").</summary>
     Public Shared Function ProductosVendidosDetallado(ByVal Codigo_Marca As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal HoraIni As Object, ByVal HoraFin As Object) As DataTable
-        Return Datos.Tabla(Vendidos(Codigo_Marca, HoraIni, HoraFin, "c.documento, c.fecha_documento, l.codigo_producto, p.producto, l.cantidad, l.precio_unitario, " &
-                           "l.precio_unitario_real AS pre_publico, l.porcentaje_descuento, l.glosa_descuento, l.importe_total", "") & " ORDER BY c.fecha_documento",
+        Return Datos.Tabla(Vendidos(Codigo_Marca, HoraIni, HoraFin, "c.documento, c.fecha_documento, CAST(c.fecha_creacion AS time(0)) AS fecha_hora_creacion, l.codigo_producto, p.producto, " &
+                           "l.cantidad, l.precio_unitario, l.precio_unitario_real AS pre_publico, l.porcentaje_descuento, l.glosa_descuento, l.importe_total, " & Clases & ", " & StockFecha, "") &
+                           " ORDER BY c.fecha_documento",
                            Horas(Codigo_Marca, Desde, Hasta, HoraIni, HoraFin))
     End Function
 
@@ -112,8 +113,8 @@ Public Class ConsultasVentasCaja_BL
     Public Shared Function ProductosVendidosResumen(ByVal Codigo_Marca As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal HoraIni As Object, ByVal HoraFin As Object) As DataTable
         Return Datos.Tabla(Vendidos(Codigo_Marca, HoraIni, HoraFin, "l.codigo_producto, p.producto, SUM(l.cantidad) AS cantidad, SUM(l.importe_total) AS importe_total, " &
                            "MAX(l.precio_unitario_real) AS pre_publico, CASE WHEN SUM(l.cantidad * l.precio_unitario_real) = 0 THEN 0 ELSE " &
-                           "100 - 100 * SUM(l.importe_total) / SUM(l.cantidad * l.precio_unitario_real) END AS porcentaje_descuento_general, SUM(l.importe_total) AS importe_total_general",
-                           " GROUP BY l.codigo_producto, p.producto") & " ORDER BY p.producto", Horas(Codigo_Marca, Desde, Hasta, HoraIni, HoraFin))
+                           "100 - 100 * SUM(l.importe_total) / SUM(l.cantidad * l.precio_unitario_real) END AS porcentaje_descuento_general, SUM(l.importe_total) AS importe_total_general, " &
+                           Clases & ", " & StockFecha, " GROUP BY l.codigo_producto, p.producto, p.categoria, p.linea, p.marca, p.temporada, c.idsucursal, s.sucursal") & " ORDER BY p.producto", Horas(Codigo_Marca, Desde, Hasta, HoraIni, HoraFin))
     End Function
 
     ''' <summary>Each salesperson's (0: all) sales between the dates: tickets, units, amounts and averages.</summary>
@@ -162,25 +163,33 @@ Public Class ConsultasVentasCaja_BL
         Return Datos.Tabla("SELECT c.idvendedor AS ""CodigoAsesor"", COALESCE(v.persona, 'SIN ASESOR') AS ""Asesor"", s.sucursal AS ""Sucursal"", COUNT(DISTINCT c.idtransaccion) AS ""Tickets"", " &
             "COALESCE(SUM(u.unidades), 0) AS ""UnidadesVendidas"", SUM(c.importe_subtotal) AS ""ImporteSubtotal"", SUM(c.importe_total) AS ""ImporteTotal"", " &
             "SUM(c.importe_total) / NULLIF(COUNT(DISTINCT c.idtransaccion), 0) AS ""TicketPromedio"", COALESCE(SUM(u.unidades), 0) / NULLIF(COUNT(DISTINCT c.idtransaccion), 0) AS ""Und/Ticket"" " &
-            "FROM cabecera_documento c LEFT JOIN persona v ON v.idpersona = c.idvendedor LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal " &
+            "FROM cabecera_documento c LEFT JOIN (SELECT codigo_vendedor, vendedor AS persona FROM vendedor) v ON v.codigo_vendedor = c.idvendedor LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal " &
             "LEFT JOIN (SELECT idtransaccion, SUM(cantidad) AS unidades FROM detalle_documento GROUP BY idtransaccion) u ON u.idtransaccion = c.idtransaccion " &
             "WHERE" & Valido & Donde & " GROUP BY c.idvendedor, v.persona, s.sucursal ORDER BY SUM(c.importe_total) DESC", par.ToArray())
     End Function
 
     Private Shared Function Vendidos(Codigo_Marca As Object, HoraIni As Object, HoraFin As Object, Columnas As String, Agrupar As String) As String
         Return "SELECT " & Columnas & " FROM detalle_documento l INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion " &
-            "LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto WHERE" & Valido & " AND (@m = 0 OR p.codigo_marca = @m) " &
+            "LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal WHERE" & Valido & " AND (@m = 0 OR p.codigo_marca = @m) " &
             "AND CAST(c.fecha_creacion AS time) BETWEEN CAST(@hi AS time) AND CAST(@hf AS time)" & Agrupar
     End Function
 
     Private Shared Function Horas(Codigo_Marca As Object, Desde As Object, Hasta As Object, HoraIni As Object, HoraFin As Object) As Object()
-        Return {"@m", CInt(Val(If(Codigo_Marca, 0))), "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@hi", Hora(HoraIni, "00:00"), "@hf", Hora(HoraFin, "23:59")}
+        Return {"@m", CInt(Val(If(Codigo_Marca, 0))), "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@hi", Hora(HoraIni, "00:00"), "@hf", Hora(HoraFin, "23:59:59", ":59:59")}
     End Function
 
-    Private Shared Function Hora(v As Object, Defecto As String) As String
+    ''' <summary>The product's classes and the sale's branch (alias s) that the screens show beside each product.</summary>
+    Private Const Clases As String = "p.categoria, p.linea, p.marca, p.temporada, s.sucursal AS ""SUCURSAL"""
+
+    ''' <summary>The product's stock now in the warehouses of the sale's branch.</summary>
+    Private Const StockFecha As String = "COALESCE((SELECT SUM(x.saldo) FROM almacen_saldo x JOIN almacen w ON w.idalmacen = x.idalmacen " &
+        "WHERE x.codigo_producto = l.codigo_producto AND w.idsucursal = c.idsucursal), 0) AS stock_fecha"
+
+    ''' <summary>An hour as "HH:mm", or a bare hour ("13"), which starts that hour or, with Hasta (":59:59"), runs to its end.</summary>
+    Private Shared Function Hora(v As Object, Defecto As String, Optional Hasta As String = ":00") As String
         If v Is Nothing OrElse IsDBNull(v) OrElse CStr(v).Trim() = "" Then Return Defecto
         If TypeOf v Is Date Then Return CDate(v).ToString("HH:mm")
-        Return CStr(v).Trim()
+        Return CStr(v).Trim() & If(CStr(v).Contains(":"), "", Hasta)
     End Function
 
     Friend Shared Function Dia(v As Object) As Date

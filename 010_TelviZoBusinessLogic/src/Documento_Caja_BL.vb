@@ -51,8 +51,15 @@ Public Class Documento_Caja_BL
                            "AND numero_documento = @n AND codigo_estado <> '05'", "@doc", CStr(If(Codigo_Documento, "")), "@s", serie, "@n", numero)
     End Function
 
+    ''' <summary>The document's lines, each numbered in codigo_detalle (its secuencia), the number the cash screens give the lines they add.</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal Codigo_Movimiento_Caja As Object) As DataTable
-        Return DocumentoVenta_BL.Listar_Todos_Detalles(Codigo_Movimiento_Caja)
+        Dim t = DocumentoVenta_BL.Listar_Todos_Detalles(Codigo_Movimiento_Caja)
+        t.Columns.Add("codigo_detalle", GetType(Integer))
+        For Each r As DataRow In t.Rows
+            r("codigo_detalle") = r("secuencia")
+        Next
+        t.AcceptChanges()
+        Return t
     End Function
 
     Public Shared Function Listar_Todos_Movimientos(ByVal Codigo_Movimiento_Caja As Object, ByVal Desde As Object, ByVal Hasta As Object) As DataTable

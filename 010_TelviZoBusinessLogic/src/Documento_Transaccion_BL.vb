@@ -329,20 +329,31 @@ Public Class Documento_Transaccion_BL
         Return EstadoCuenta("a.idvendedor = @id", IdVendedor, FechaIni, FechaFin, Filtro)
     End Function
 
+    ''' <summary>The kind of sale that the statements print (CONTADO, CREDITO, PROMOCION): every credit term, and a letter of exchange (no payment form), is CREDITO.</summary>
+    Private Const FormaPagoCuenta As String = "CASE WHEN a.forma_pago IS NULL OR a.forma_pago LIKE 'CREDITO%' THEN 'CREDITO' ELSE a.forma_pago END AS forma_pago"
+
     ''' <summary>Each document of the period with each of its collections (one row per collection, or one without any).</summary>
     Private Shared Function EstadoCuenta(ByVal Quien As String, ByVal Id As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.idtransaccion, a.documento, a.fecha_documento, a.persona, a.vendedor, a.forma_pago, a.importe_total, a.estado, a.saldo, mv.fecha_cobranza, " &
+        Return Datos.Tabla("SELECT a.idtransaccion, a.documento, a.fecha_documento, a.persona, a.vendedor, " & FormaPagoCuenta & ", a.importe_total, a.estado, a.saldo, mv.fecha_cobranza, " &
             "mv.importe AS importe_acuenta, mv.documento_referencia AS recibo_cobranza FROM (" & Cartera & " AND " & Quien & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
             Datos.Filtro(Filtro) & ") a) a LEFT JOIN movimiento_documento mv ON mv.idtransaccion = a.idtransaccion AND mv.codigo_estado <> '05' ORDER BY a.fecha_documento, a.idtransaccion, mv.movimiento",
             "@id", CInt(Val(If(Id, 0))), "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
-    ''' <summary>Sales collected by the seller in the period and the commission they earn (vendedor.porc_comision).</summary>
+    ''' <summary>The seller's sales of the period per product (point of sale and wholesale; credit notes take away): units and amounts sold cash (contado),
+    ''' on credit and free (promocion), and the product's commission per unit (producto.comision).</summary>
     Public Shared Function ComisionesPorVendedorPorFechas(ByVal IdVendedor As Object, ByVal FechaIni As Date, ByVal FechaFin As Date) As DataTable
-        Return Datos.Tabla("SELECT c.idvendedor, v.vendedor, c.documento, c.fecha_documento, p.persona, mv.fecha, mv.importe, v.porc_comision, " &
-            "ROUND(mv.importe * v.porc_comision / 100, 2) AS comision FROM movimiento_documento mv JOIN cabecera_documento c ON c.idtransaccion = mv.idtransaccion " &
-            "JOIN vendedor v ON v.codigo_vendedor = c.idvendedor LEFT JOIN persona p ON p.idpersona = c.idpersona WHERE mv.codigo_estado <> '05' AND (@v = 0 OR c.idvendedor = @v) " &
-            "AND CAST(mv.fecha AS date) BETWEEN @ini AND @fin ORDER BY v.vendedor, mv.fecha", "@v", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni.Date, "@fin", FechaFin.Date)
+        Const Contado = "l.importe_total <> 0 AND COALESCE(f.nro_dias, 0) = 0", Credito = "l.importe_total <> 0 AND f.nro_dias > 0"
+        Return Datos.Tabla("SELECT l.codigo_producto, p.producto, p.codigo_unimed, u.unidad_medida, p.comision, " &
+            "SUM(CASE WHEN " & Contado & " THEN s.signo * l.cantidad ELSE 0 END) AS cantidad_contado, SUM(CASE WHEN " & Credito & " THEN s.signo * l.cantidad ELSE 0 END) AS cantidad_credito, " &
+            "SUM(s.signo * (CASE WHEN l.importe_total = 0 THEN l.cantidad ELSE 0 END + COALESCE(l.cantidad_regalo, 0))) AS cantidad_promocion, " &
+            "SUM(s.signo * (l.cantidad + COALESCE(l.cantidad_regalo, 0))) AS cantidad_total, SUM(CASE WHEN " & Contado & " THEN s.signo * l.importe_total ELSE 0 END) AS importe_contado, " &
+            "SUM(CASE WHEN " & Credito & " THEN s.signo * l.importe_total ELSE 0 END) AS importe_credito, CAST(0 AS numeric(18,2)) AS importe_promocion, SUM(s.signo * l.importe_total) AS importe_total " &
+            "FROM cabecera_documento c JOIN (SELECT codigo_documento, CASE WHEN flag_notacredito = 'S' THEN -1 ELSE 1 END AS signo FROM documento WHERE flag_venta = 'S') s " &
+            "ON s.codigo_documento = c.codigo_documento JOIN detalle_documento l ON l.idtransaccion = c.idtransaccion LEFT JOIN forma_pago f ON f.codigo_forpag = c.codigo_forpag " &
+            "LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto LEFT JOIN unidad_medida u ON u.codigo_unimed = p.codigo_unimed WHERE c.codigo_estado <> '05' " &
+            "AND (@v = 0 OR c.idvendedor = @v) AND CAST(c.fecha_documento AS date) BETWEEN @ini AND @fin GROUP BY l.codigo_producto, p.producto, p.codigo_unimed, u.unidad_medida, p.comision " &
+            "ORDER BY p.producto", "@v", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni.Date, "@fin", FechaFin.Date)
     End Function
 
     ''' <summary>Per customer of the seller: documents, amount sold and collected in the period.</summary>
@@ -363,9 +374,11 @@ Public Class Documento_Transaccion_BL
     End Function
 
     Public Shared Function VentasFormasPago(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
-        Return Datos.Tabla("SELECT mv.codigo_forma_pagoventa, f.forma_pagoventa, c.codigo_moneda, COUNT(*) AS cantidad, SUM(mv.importe) AS importe FROM movimiento_documento mv " &
-            "JOIN cabecera_documento c ON c.idtransaccion = mv.idtransaccion LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = mv.codigo_forma_pagoventa " &
-            "WHERE mv.codigo_estado <> '05' AND CAST(mv.fecha AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) GROUP BY mv.codigo_forma_pagoventa, f.forma_pagoventa, c.codigo_moneda " &
+        Return Datos.Tabla("SELECT mv.codigo_forma_pagoventa, f.forma_pagoventa, mv.codigo_moneda, COUNT(*) AS cantidad, SUM(mv.importe) AS importe FROM (" &
+            "SELECT m.codigo_forma_pagoventa, c.codigo_moneda, m.importe, m.fecha FROM movimiento_documento m JOIN cabecera_documento c ON c.idtransaccion = m.idtransaccion WHERE m.codigo_estado <> '05' " &
+            "UNION ALL SELECT m.codigo_forma_pagoventa, m.codigo_moneda, m.importe_total, m.fecha FROM movimiento_caja_venta m JOIN cabecera_documento c ON c.idtransaccion = m.idtransaccion " &
+            "WHERE c.codigo_estado <> '05') mv LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = mv.codigo_forma_pagoventa " &
+            "WHERE CAST(mv.fecha AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) GROUP BY mv.codigo_forma_pagoventa, f.forma_pagoventa, mv.codigo_moneda " &
             "ORDER BY mv.codigo_forma_pagoventa", "@ini", Fecha(FechaIni), "@fin", Fecha(FechaFin))
     End Function
 

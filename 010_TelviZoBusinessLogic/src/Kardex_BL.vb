@@ -464,12 +464,20 @@ Public Class Kardex_BL
             "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
     End Function
 
-    ''' <summary>Exits of the distribution order (kardex.idorden) against what came back, per product.</summary>
+    ''' <summary>The guides of the distribution orders (kardex.iddistribucion; 0: all), one row per guide and product: what went out (1. SALIDA)
+    ''' and what came back (2. INGRESO), in units (cantidad, also in cajas until the screen splits them by presentation); Filtro is given SQL over a.</summary>
     Public Shared Function analisisLiquidacionPorOD(ByVal IdOrden As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla("SELECT k.idorden, d.codigo_producto, p.producto, SUM(CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END) AS despachado, " &
-            "SUM(CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END) AS devuelto, SUM(CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE -d.cantidad END) AS liquidado " &
-            "FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE k.codigo_estado <> '05' " &
-            "AND (@o = 0 OR k.idorden = @o)" & Datos.Filtro(Filtro) & " GROUP BY k.idorden, d.codigo_producto, p.producto ORDER BY k.idorden, p.producto", "@o", Id(IdOrden))
+        Return Datos.Tabla("SELECT a.* FROM (SELECT k.iddistribucion, e.estado AS estado_od, CAST(k.fecha AS date) AS fecha, k.fecha AS fecha_emision, dc.documento AS tipo_documento, " &
+            "CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS numero_documento, v.vendedor, COALESCE(k.nombre, pe.persona) AS persona, " &
+            "k.usuario_creador, CASE WHEN k.tipo_movimiento = 'S' THEN '1. SALIDA' ELSE '2. INGRESO' END AS tipo_movimiento, d.codigo_producto, p.producto, p.codigo_barras, " &
+            "p.codigo_unimed, u.unidad_medida, p.codigo_categoria AS idcategoria, p.categoria, p.linea, p.sublinea, SUM(d.cantidad) AS cantidad, SUM(d.cantidad) AS cajas, " &
+            "CAST(0 AS numeric(18,4)) AS botellas, CAST(0 AS numeric(18,4)) AS saldo_cajas, CAST(0 AS numeric(18,4)) AS saldo_botellas FROM kardex k " &
+            "JOIN detalle_kardex d ON d.idkardex = k.idkardex JOIN orden_distribucion o ON o.iddistribucion = k.iddistribucion LEFT JOIN estado e ON e.codigo_estado = o.codigo_estado " &
+            "LEFT JOIN vendedor v ON v.codigo_vendedor = o.idvendedor LEFT JOIN persona pe ON pe.idpersona = k.idpersona LEFT JOIN documento dc ON dc.codigo_documento = k.codigo_documento " &
+            "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto LEFT JOIN unidad_medida u ON u.codigo_unimed = p.codigo_unimed WHERE k.codigo_estado <> '05' " &
+            "AND (@o = 0 OR k.iddistribucion = @o) GROUP BY k.idkardex, k.iddistribucion, e.estado, k.fecha, dc.documento, k.numero_serie, k.numero_documento, v.vendedor, k.nombre, " &
+            "pe.persona, k.usuario_creador, k.tipo_movimiento, d.codigo_producto, p.producto, p.codigo_barras, p.codigo_unimed, u.unidad_medida, p.codigo_categoria, p.categoria, " &
+            "p.linea, p.sublinea) a WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY a.iddistribucion, a.tipo_movimiento, a.producto", "@o", Id(IdOrden))
     End Function
 
     Public Shared Function liquidacionDevoluciones(ByVal IdOrden As Object) As DataTable

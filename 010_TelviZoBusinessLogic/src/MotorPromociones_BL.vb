@@ -396,7 +396,7 @@ Public Class MotorPromociones_BL
             "FROM (SELECT c.idtransaccion AS IDTRANSACCION, COALESCE(c.documento, CAST(c.numero_documento AS varchar(20))) AS NUMERO_DOCUMENTO, c.fecha_documento AS FECHA_DOCUMENTO, " &
             "c.fecha_creacion AS FECHA_CREACION, c.importe_subtotal AS IMPORTE_SUBTOTAL, c.importe_impuesto AS IMPORTE_IGV, c.importe_total AS IMPORTE_TOTAL, s.sucursal AS SUCURSAL, " &
             "v.persona AS VENDEDOR, c.nombre AS NOMBRES, c.idsucursal AS IDSUCURSAL FROM cabecera_documento c LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal " &
-            "LEFT JOIN persona v ON v.idpersona = c.idvendedor WHERE c.codigo_estado <> '05' AND EXISTS (SELECT 1 FROM detalle_documento d WHERE d.idtransaccion = c.idtransaccion " &
+            "LEFT JOIN (SELECT codigo_vendedor, vendedor AS persona FROM vendedor) v ON v.codigo_vendedor = c.idvendedor WHERE c.codigo_estado <> '05' AND EXISTS (SELECT 1 FROM detalle_documento d WHERE d.idtransaccion = c.idtransaccion " &
             "AND d.importe_descuento > 0 AND COALESCE(d.idmotor, 0) = 0)) a WHERE 1 = 1" & Datos.Filtro(Cadena_Where) & " ORDER BY a.FECHA_CREACION")
     End Function
 

@@ -48,18 +48,19 @@ Public Class OrdenDistribucion_BL
         End Using
     End Function
 
+    ''' <summary>Activation opens a created order (26) for its route and liquidation: state 06, the one the liquidation screens pick.</summary>
     Public Shared Function activarOD(ByVal Iddistribucion As Object) As Boolean
-        Return Estado(Iddistribucion, "codigo_estado = '01'", "codigo_estado = '26'", "ACTIVACION")
+        Return Estado(Iddistribucion, "codigo_estado = '06'", "codigo_estado = '26'", "ACTIVACION")
     End Function
 
     ''' <summary>Logistics approves the dispatch of an active order (flag_logistica).</summary>
     Public Shared Function aprobacionLogisticaOD(ByVal Iddistribucion As Object) As Boolean
-        Return Estado(Iddistribucion, "flag_logistica = 'S'", "codigo_estado = '01'", "APROBACION LOGISTICA")
+        Return Estado(Iddistribucion, "flag_logistica = 'S'", "codigo_estado = '06'", "APROBACION LOGISTICA")
     End Function
 
     ''' <summary>Treasury approves the liquidation, which closes the order (10) with its voucher.</summary>
     Public Shared Function aprobacionTesoreriaOD(ByVal Iddistribucion As Object, ByVal BEVou As Voucher_BE) As Boolean
-        If Not Estado(Iddistribucion, "flag_tesoreria = 'S', codigo_estado = '10'", "codigo_estado = '01' AND flag_logistica = 'S'", "APROBACION TESORERIA") Then Return False
+        If Not Estado(Iddistribucion, "flag_tesoreria = 'S', codigo_estado = '10'", "codigo_estado = '06' AND flag_logistica = 'S'", "APROBACION TESORERIA") Then Return False
         If BEVou IsNot Nothing AndAlso BEVou.IdVoucher > 0 Then Datos.Ejecutar("UPDATE orden_distribucion SET idvoucher_liquidacion = @v WHERE iddistribucion = @id", "@v", BEVou.IdVoucher, "@id", CInt(Val(If(Iddistribucion, 0))))
         Return True
     End Function

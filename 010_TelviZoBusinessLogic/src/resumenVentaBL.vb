@@ -18,11 +18,11 @@ Public Class resumenVentaBL
         Return ds
     End Function
 
-    ''' <summary>The valid documents of the company and branch (0: all) between the dates.</summary>
+    ''' <summary>The valid sales documents (documento.flag_venta; letters of exchange are not sales) of the company and branch (0: all) between the dates.</summary>
     Public Shared Function listaVentasPorFecha(ByVal Desde As Object, ByVal Hasta As Object, ByVal IdEmpresa As Object, ByVal IdSucursal As Object) As DataTable
         Return Datos.Tabla("SELECT e.empresa, e.ruc, c.fecha_documento, d.abreviado, c.documento AS numero_documento, c.nombre, c.importe_subtotal AS subtotal, c.importe_impuesto AS iva, " &
                            "c.importe_total AS total FROM cabecera_documento c LEFT JOIN empresa e ON e.idempresa = c.idempresa LEFT JOIN documento d ON d.codigo_documento = c.codigo_documento " &
-                           "WHERE c.codigo_estado <> '05' AND c.idempresa = @e AND (@s = 0 OR c.idsucursal = @s) AND c.fecha_documento >= @d AND c.fecha_documento < @h " &
+                           "WHERE c.codigo_estado <> '05' AND d.flag_venta = 'S' AND c.idempresa = @e AND (@s = 0 OR c.idsucursal = @s) AND c.fecha_documento >= @d AND c.fecha_documento < @h " &
                            "ORDER BY c.fecha_documento, c.documento", "@e", CInt(Val(If(IdEmpresa, 0))), "@s", CInt(Val(If(IdSucursal, 0))),
                            "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1))
     End Function
