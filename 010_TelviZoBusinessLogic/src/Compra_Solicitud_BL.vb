@@ -25,7 +25,7 @@ Public Class Compra_Solicitud_BL
     Private Const Detalle As String = "SELECT b.idsolicitud, b.codigo_producto, b.descripcion_articulo, b.descripcion_articulo AS producto, b.idalmacen, b.marca, b.flag_inafecto, " &
         "b.cantidad_solicitada, b.obs_item, b.codigo_unimed, b.codigo_presentacion, b.precio_referencial, b.idpersona_proveedor_ref, b.cantidad_proforma, b.cantidad_atendida, " &
         "b.cantidad_solicitada - b.cantidad_atendida AS cantidad_pendiente, b.centro_costo, b.importe_total, b.fecha_entrega, b.codigo_estado, e.estado, b.partida, b.cuenta, " &
-        "b.tipo_compra, b.tipo_compra AS codigo_compra, " &
+        "b.tipo_compra, (SELECT MIN(c.codigo_compra) FROM producto_compra c WHERE c.codigo_producto = b.codigo_producto) AS codigo_compra, " &
         "(SELECT SUM(x.cantidad) FROM compras_orden_detalle x JOIN compras_orden_cabecera y ON y.idorden = x.idorden WHERE x.idsolicitud = b.idsolicitud AND x.codigo_producto = b.codigo_producto AND y.codigo_estado <> '05') AS cantidad_oc_solicitada, " &
         "(SELECT MAX(x.idorden) FROM compras_orden_detalle x WHERE x.idsolicitud = b.idsolicitud AND x.codigo_producto = b.codigo_producto) AS idorden, " &
         "a.numero_solicitud, a.numero_solicitud AS numero_solicitud_doc, a.idauditoria, a.idauditoria AS idauditoria_solicitud, a.area_trabajo, a.titulo_uso, a.fecha_solicitud, a.idproyecto, " &
@@ -104,13 +104,14 @@ Public Class Compra_Solicitud_BL
         Return CDate(Datos.Escalar("SELECT GETDATE()"))
     End Function
 
-    ''' <summary>Inserts the request (next number) with its lines and distributions; lines without their own distributions
-    ''' take the rows of TBDist with their product. Returns the new id.</summary>
+    ''' <summary>Inserts the request (next number; generated, 03, when no state is given) with its lines and distributions;
+    ''' lines without their own distributions take the rows of TBDist with their product. Returns the new id.</summary>
     Public Shared Function Nuevo(ByVal BE As Compra_Solicitud_BE, ByVal TBDist As DataTable) As Integer
         Using l As New Datos.Lote()
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "CREACION")
             BE.Numero_Solicitud = CInt(l.Escalar("SELECT COALESCE(MAX(numero_solicitud), 0) + 1 FROM compras_solicitud_cabecera"))
             If String.IsNullOrEmpty(BE.Usuario_creacion) Then BE.Usuario_creacion = Datos.Usuario()
+            If String.IsNullOrEmpty(BE.Codigo_Estado) Then BE.Codigo_Estado = "03"
             BE.IdSolicitud = l.Insertar("INSERT INTO compras_solicitud_cabecera (numero_solicitud, " & Campos & ", idempresa, idauditoria) VALUES (@Numero_Solicitud, " &
                                         Valores() & ", @empresa, @IdAuditoria)", Datos.DeBE(BE, "@empresa", Datos.IdEmpresa()))
             GrabarDetalles(l, BE, TBDist)

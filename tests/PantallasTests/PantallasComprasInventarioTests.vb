@@ -39,6 +39,26 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
+    ''' <summary>Solicitudes > Nuevo with two picked products: the lines keep their purchase code, and the request Grabar saves
+    ''' (no state given) is listed among the pending ones with both lines.</summary>
+    <Fact>
+    Public Sub SolicitudDeDosLineasSeGrabaYSeLista()
+        Dim elegidos As New DataTable
+        For Each c In {"codigo_producto", "producto", "flag_inafecto", "codigo_unimed", "codigo_compra"} : elegidos.Columns.Add(c) : Next
+        elegidos.Columns.Add("saldo", GetType(Decimal))
+        elegidos.Rows.Add("1000100001", "JEAN CLASICO AZUL 30", "N", "01", "PD-1000100001", -3D)
+        elegidos.Rows.Add("1000100002", "JEAN CLASICO NEGRO 32", "N", "01", "PD-1000100002", 4D)
+        Using pantalla As New Tran_Solicitud_Edit
+            pantalla.Id_Registro = 0
+            pantalla.Filas = elegidos.Select()
+            pantalla.Show()
+            pantalla.Grabar_Solicitud()
+            Dim id = Compra_Solicitud_BL.Nuevo(CType(GetType(Tran_Solicitud_Edit).GetField("BE", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), Compra_Solicitud_BE), Nothing)
+            Assert.Single(Compra_Solicitud_BL.Listar_Todos_Cabecera(Nothing, Nothing, "ISNULL(a.flag_aprobado,'N')<>'S' AND a.codigo_estado<>'05'").Select("idsolicitud=" & id))
+            Assert.Equal({"PD-1000100001", "PD-1000100002"}, Compra_Solicitud_BL.Listar_Todos_Detalles(id).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codigo_compra"))))
+        End Using
+    End Sub
+
     ''' <summary>Parte de Entrada Directa > Generar Parte de Entrada: the order's pending line comes into the entry, in the
     ''' order's warehouse, each caption on its field's row.</summary>
     <Fact>
