@@ -438,3 +438,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
 (9502, 'codigo_movimiento_caja', 'documento', 'Documentos por cobrar', 'SELECT c.idtransaccion AS codigo_movimiento_caja, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.importe_total - c.importe_acuenta AS pendiente FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.importe_acuenta < c.importe_total AND c.codigo_documento NOT IN (''003'', ''069'')'),
 (9503, 'idtransaccion', 'documento', 'Ventas', 'SELECT c.idtransaccion, c.idtransaccion AS codigo_movimiento_caja, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.codigo_documento, c.numero_serie, c.numero_documento, c.flag_docmanual, c.tipo_cambio AS tipocambio FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.codigo_documento NOT IN (''003'', ''069'')')
 ON CONFLICT (idbusqueda) DO NOTHING;
+-- 9504: the cost centres whose accounting destination is set (Man_Centro_Costo_Contable_Edit).
+INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
+(9504, 'id_registro', 'descripcion', 'Centros de costo', 'SELECT d.idcc, d.centro_costo AS id_registro, d.descripcion FROM centro_costo_detalle d WHERE d.codigo_estado = ''01''')
+ON CONFLICT (idbusqueda) DO NOTHING;

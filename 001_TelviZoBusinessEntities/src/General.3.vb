@@ -1439,7 +1439,8 @@ Partial Public Module General
         Detraccion_C = 17
         CuentasxCobrar = 18
         Caja = 19
-        Ninguna = 20
+        ''' <summary>No balance kind: the document picker (Registrado) loads both sides, as with Ambos.</summary>
+        Ninguna = 0
     End Enum
 
     ''' <summary>

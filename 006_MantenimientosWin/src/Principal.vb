@@ -124,6 +124,7 @@ Public Class Principal
             Case "Man_Centro_Costo_Contable_Edit"
                 pantalla.IdPlanContable = Plan_Contable_BL.traerIDPlanContablePorEmpresaPorAnio()
                 pantalla.Anio = Now.Year
+                Return Elegir(pantalla, Busqueda.CentrosCosto, False)
             Case "VentaTortevexDet"
                 pantalla.fecha = Now.ToShortDateString()
                 pantalla.idsucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))
@@ -151,6 +152,7 @@ Public Class Principal
         TomasInventario = 9501
         DocumentosPorCobrar = 9502
         Ventas = 9503
+        CentrosCosto = 9504
     End Enum
 
     ''' <summary>

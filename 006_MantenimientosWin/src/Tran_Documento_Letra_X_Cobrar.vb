@@ -50,8 +50,10 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar
     End Sub
 
     Private Sub btnEditar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEditar.ItemClick
-        If Val(BandedGridView1.GetFocusedRowCellValue("idcredito")) > 0 Then
-            Abrir(CInt(BandedGridView1.GetFocusedRowCellValue("idcredito")))
+        ' A letter opens the credit that issued it.
+        Dim id = Val(If(XtraTabControl1.SelectedTabPage Is XtraTabPage2, BandedGridView2.GetFocusedRowCellValue("idcredito"), BandedGridView1.GetFocusedRowCellValue("nro_credito")))
+        If id > 0 Then
+            Abrir(CInt(id))
         Else
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
         End If

@@ -186,7 +186,6 @@ Partial Public Class Tran_Liquidacion_Edit
     Public Sub Registrado(ByVal Editar As Boolean)
         If Editar Then
             Dim Mensaje As New Tran_Provision_Registrado_Edit
-            Mensaje.Dispose()
             Mensaje.IdProvision = GridView2.GetFocusedRowCellValue("idprovision")
             Mensaje.Codigo_Moneda = cbMoneda.EditValue
             Mensaje.Importe_Acuenta = GridView2.GetFocusedRowCellValue("importe")
@@ -234,10 +233,10 @@ Partial Public Class Tran_Liquidacion_Edit
                     Actualizar_Labels()
                 End If
             End If
+            Mensaje.Dispose()
         Else
 
             Dim Mensaje_ As New Tran_Provision_Registrado
-            Mensaje_.Dispose()
             Mensaje_.Programa = TelviZo.BusinessEntities.General.ePrograma.Liquidacion
             Mensaje_.Fecha = deFechaEmision.EditValue
             ' Provisions already on the grid are excluded from the picker query, so the same
@@ -341,6 +340,7 @@ Partial Public Class Tran_Liquidacion_Edit
                     End If
                 Next row_nuevo
             End If
+            Mensaje_.Dispose()
         End If
 
         ' Reloads the grid and totals so newly added or edited rows show their converted amounts.

@@ -10,8 +10,9 @@ Public Class Busqueda_Nuevo_BL
     End Function
 
     ''' <summary>The rows of the search's query whose value or display column contains Cadena (all when empty) and that meet
-    ''' Filtro (given SQL over a); Flag_Masivo brings every row, otherwise the first 500.</summary>
+    ''' Filtro (given SQL over a); Flag_Masivo brings every row, otherwise the first 500. A finder with no kind set (0) finds nothing.</summary>
     Public Shared Function Listar(ByVal Cadena As String, ByVal Filtro As String, ByVal TipoBusqueda As Integer, ByVal Flag_Sede_Central As Boolean, ByVal Flag_Masivo As Boolean) As DataTable
+        If TipoBusqueda = 0 Then Return New DataTable
         Dim r = Datos.Tabla("SELECT consulta, valuemember, displaymember FROM busqueda_nuevo WHERE idbusqueda = @id", "@id", TipoBusqueda)
         If r.Rows.Count = 0 Then Throw New ArgumentException("Búsqueda no definida: " & TipoBusqueda)
         ' Given filters also name the query's columns under other aliases (b., p., D.): they are the columns of a.

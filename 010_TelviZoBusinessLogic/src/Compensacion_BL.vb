@@ -45,18 +45,8 @@ Public Class Compensacion_BL
                            ", COALESCE(@Codigo_Estado, '01'))", Datos.DeBE(d, "@id", BE.IdCompensacion))
             Next
         End If
-        If BE_Prov_Mov IsNot Nothing Then
-            For Each m In BE_Prov_Mov
-                m.IdCompensacion = BE.IdCompensacion
-                l.Ejecutar("INSERT INTO movimiento_provision (idprovision, secuencia, fecha, tipo_pago, numero_documento, importe, importe_soles, importe_dolares, tipo_cambio, " &
-                           "codigo_banco, cuenta_banco, idcompensacion, idliquidacion, cuenta, nota, idauditoria) SELECT @IdProvision, COALESCE(MAX(secuencia), 0) + 1, @Fecha, @Tipo_Pago, " &
-                           "@Numero_Documento, @Importe, @Importe_Soles, @Importe_Dolares, @Tipo_Cambio, @Codigo_Banco, @Cuenta_Banco, @IdCompensacion, @IdLiquidacion, @Cuenta, @Nota, " &
-                           "@IdAuditoria FROM movimiento_provision WHERE idprovision = @IdProvision", Datos.DeBE(m))
-            Next
-        End If
-        ' A provision whose payments reach its total is settled (cancelado), and one no longer so is open again: the document pickers leave out settled ones.
-        l.Ejecutar("UPDATE provision a SET cancelado = CASE WHEN (SELECT ABS(COALESCE(SUM(y.importe_soles), 0)) FROM movimiento_provision y WHERE y.idprovision = a.idprovision) >= ABS(a.total_soles) " &
-                   "THEN 'S' ELSE 'N' END WHERE a.cancelado = 'S' OR a.idprovision IN (SELECT idprovision FROM movimiento_provision WHERE idcompensacion = @id)", "@id", BE.IdCompensacion)
+        If BE_Prov_Mov IsNot Nothing Then BE_Prov_Mov.ForEach(Sub(m) m.IdCompensacion = BE.IdCompensacion)
+        Pagos(l, BE_Prov_Mov, "idcompensacion", BE.IdCompensacion)
         If BE_Doc_Mov IsNot Nothing Then
             For Each m In BE_Doc_Mov
                 l.Ejecutar("INSERT INTO movimiento_documento (idtransaccion, movimiento, fecha, codigo_moneda, importe, importe_mn, importe_me, tipo_cambio, glosa, idcompensacion, " &
@@ -78,6 +68,20 @@ Public Class Compensacion_BL
             l.Ejecutar("UPDATE compensacion SET idvoucher = @v, flag_contabilizado = 'S', anio_contable = @a, mes_contable = @m, libro_contable = @lib WHERE idcompensacion = @id",
                        "@v", idv, "@a", BE_Vou.Anio, "@m", BE_Vou.Mes, "@lib", BE_Vou.Codigo_Libro, "@id", BE.IdCompensacion)
         End If
+    End Sub
+
+    ''' <summary>Records the payments of the provisions made by a compensation or a settlement (their idcompensacion / idliquidacion set)
+    ''' and marks as settled (cancelado) each provision whose payments reach its total, or open again one no longer so.</summary>
+    Friend Shared Sub Pagos(ByVal l As Datos.Lote, ByVal BE_Prov_Mov As List(Of Provision_BE.MovimientoBE), ByVal Columna As String, ByVal Id As Integer)
+        For Each m In If(BE_Prov_Mov, New List(Of Provision_BE.MovimientoBE))
+            l.Ejecutar("INSERT INTO movimiento_provision (idprovision, secuencia, fecha, tipo_pago, numero_documento, importe, importe_soles, importe_dolares, tipo_cambio, " &
+                       "codigo_banco, cuenta_banco, idcompensacion, idliquidacion, cuenta, nota, idauditoria) SELECT @IdProvision, COALESCE(MAX(secuencia), 0) + 1, @Fecha, @Tipo_Pago, " &
+                       "@Numero_Documento, @Importe, @Importe_Soles, @Importe_Dolares, @Tipo_Cambio, @Codigo_Banco, @Cuenta_Banco, @IdCompensacion, @IdLiquidacion, @Cuenta, @Nota, " &
+                       "@IdAuditoria FROM movimiento_provision WHERE idprovision = @IdProvision", Datos.DeBE(m))
+        Next
+        ' The document pickers leave out settled provisions.
+        l.Ejecutar("UPDATE provision a SET cancelado = CASE WHEN (SELECT ABS(COALESCE(SUM(y.importe_soles), 0)) FROM movimiento_provision y WHERE y.idprovision = a.idprovision) >= ABS(a.total_soles) " &
+                   "THEN 'S' ELSE 'N' END WHERE a.cancelado = 'S' OR a.idprovision IN (SELECT idprovision FROM movimiento_provision WHERE " & Columna & " = @id)", "@id", Id)
     End Sub
 
     Public Shared Function Obtener_Cabecera(ByVal IdCompensacion As Object) As Compensacion_BE

@@ -46,14 +46,17 @@ Public Class Cuenta_Banco_BL
         "flag_pago_masivo, puerto_impresion, flag_touch_panel, serie_impresora, observacion_documentos, serie_documento_electronico, numero_actual_electronico, " &
         "idsucursal, flag_ticket, numero_actual, numero_serie"
 
+    ' The series a cash box is given (numero_serie) is the series its lists and the register read (serie_documento).
+    Private Const SerieDocumento As String = "CAST(NULLIF(@Numero_serie, 0) AS varchar(10))"
+
     Public Shared Function Nuevo(ByVal BE As Cuenta_Banco_BE) As Boolean
         Using l As New Datos.Lote()
             BE.IdAuditoria = l.Auditar(0, "CREACION")
             ' A cash box (CajasEdit) comes with no code of its own: it takes the next number of its bank.
             If String.IsNullOrEmpty(BE.Cuenta_Banco) Then BE.Cuenta_Banco = CStr(l.Escalar("SELECT RIGHT('0000' || CAST(COALESCE(MAX(CAST(cuenta_banco AS int)), 0) + 1 AS varchar(10)), 4) " &
                 "FROM cuenta_banco WHERE codigo_banco = @b AND cuenta_banco ~ '^[0-9]+$'", "@b", BE.Codigo_Banco))
-            l.Ejecutar("INSERT INTO cuenta_banco (codigo_banco, cuenta_banco, " & Campos & ", idempresa, codigo_estado, idauditoria) VALUES (@Codigo_Banco, @Cuenta_Banco, @" &
-                       Campos.Replace(", ", ", @") & ", @e, COALESCE(@Codigo_Estado, '01'), @IdAuditoria)", Datos.DeBE(BE, "@e", Datos.IdEmpresa()))
+            l.Ejecutar("INSERT INTO cuenta_banco (codigo_banco, cuenta_banco, " & Campos & ", serie_documento, idempresa, codigo_estado, idauditoria) VALUES (@Codigo_Banco, @Cuenta_Banco, @" &
+                       Campos.Replace(", ", ", @") & ", " & SerieDocumento & ", @e, COALESCE(@Codigo_Estado, '01'), @IdAuditoria)", Datos.DeBE(BE, "@e", Datos.IdEmpresa()))
             GrabarDetalles(l, BE)
             l.Confirmar()
         End Using
@@ -64,7 +67,7 @@ Public Class Cuenta_Banco_BL
         Using l As New Datos.Lote()
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "MODIFICACION")
             Dim n = l.Ejecutar("UPDATE cuenta_banco SET " & String.Join(", ", Array.ConvertAll(Campos.Split(","c), Function(c) c.Trim() & " = @" & c.Trim())) &
-                               ", codigo_estado = COALESCE(@Codigo_Estado, codigo_estado), idauditoria = @IdAuditoria WHERE codigo_banco = @Codigo_Banco AND cuenta_banco = @Cuenta_Banco",
+                               ", serie_documento = COALESCE(" & SerieDocumento & ", serie_documento), codigo_estado = COALESCE(@Codigo_Estado, codigo_estado), idauditoria = @IdAuditoria WHERE codigo_banco = @Codigo_Banco AND cuenta_banco = @Cuenta_Banco",
                                Datos.DeBE(BE))
             GrabarDetalles(l, BE)
             l.Confirmar()

@@ -7,19 +7,22 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>One row per wholesale document with its collections and balance, alias a inside; callers append given SQL
     ''' filters and close the parenthesis: Cartera &amp; " AND ..." &amp; ") a WHERE ...".</summary>
-    Friend Const Cartera As String = "SELECT * FROM (SELECT a.idtransaccion, a.codigo_documento, c.abreviado AS abreviado, a.numero_serie, a.numero_documento, " &
+    Friend Const Cartera As String = "SELECT *, importe_total_soles AS importe_neto_cobrar_soles, importe_total_dolares AS importe_neto_cobrar_dolares, " &
+        "importe_acuenta_soles AS importe_a_cuenta_total_soles, importe_acuenta_dolares AS importe_a_cuenta_total_dolares, saldo_total_soles AS importe_saldo_total_soles, " &
+        "saldo_total_dolares AS importe_saldo_total_dolares FROM (SELECT a.idtransaccion, a.codigo_documento, c.abreviado AS abreviado, a.numero_serie, a.numero_documento, " &
         "a.documento, a.documento AS doc, a.documento AS comprobante, a.fecha_documento, a.fecha_documento AS fecha, a.fecha_documento AS fecha_emision, a.fecha_vencimiento, " &
-        "a.fecha_vencimiento AS vencimiento, CAST(CURRENT_DATE - CAST(a.fecha_vencimiento AS date) AS int) AS dias_vence, a.fecha_creacion, a.idpersona, a.idpersona AS codigo_cliente, " &
+        "a.fecha_vencimiento AS vencimiento, CAST(CURRENT_DATE - CAST(a.fecha_vencimiento AS date) AS int) AS dias_vence, a.fecha_creacion, a.idpersona, a.idpersona AS codigo_cliente, COALESCE(NULLIF(a.tipo_persona, 0), 1) AS tipo_persona, " &
+        "a.idproyecto, (SELECT pr.proyecto FROM proyecto pr WHERE pr.idproyecto = a.idproyecto) AS proyecto, " &
         "b.persona, b.persona AS nombre_cliente, b.nombre_comercial, b.numero_identidad, b.direccion_entrega, b.distrito, b.ubigeo, b.ubigeo AS codigo_ubigeo, " &
         "b.departamento AS dpto, b.ciudad AS provincia, a.codigo_banco AS banco, (SELECT MIN(cd.idcredito) FROM credito_documento cd WHERE cd.idtransaccion = a.idtransaccion) AS nro_credito, " &
         "a.codigo_moneda, d.abreviado AS mon, d.moneda, COALESCE(m.cobrado, 0) AS importe_amortizacion, " &
         "a.tipo_cambio, a.codigo_forpag, f.forma_pago, a.idvendedor, v.vendedor, z.zona, a.iddistribucion, a.idpedido, a.idkardex, a.idvoucher, 0 AS idauditoria_vou, " &
-        "0 AS idauditoria_kardex, 0 AS idprovision, a.glosa, a.comentario, a.documento_ref AS referencia, a.numero_unico, a.codigo_estado, e.estado, a.flag_contabilizado, " &
+        "0 AS idauditoria_kardex, 0 AS idprovision, COALESCE(a.glosa, '') AS glosa, a.comentario, a.documento_ref AS referencia, a.numero_unico, a.codigo_estado, e.estado, a.flag_contabilizado, " &
         "a.importe_subtotal, a.importe_impuesto AS importe_igv, a.importe_descuento, a.importe_inafecto, a.importe_icbper, a.importe_total, a.importe_total AS total, " &
         "COALESCE(m.cobrado, 0) AS importe_acuenta, a.importe_total - COALESCE(m.cobrado, 0) AS saldo, a.usuario_creacion, a.maquina_creacion, a.idauditoria, " &
-        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total END AS importe_total_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE 0 END AS importe_total_dolares, " &
-        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_subtotal END AS importe_subtotal_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_subtotal ELSE 0 END AS importe_subtotal_dolares, " &
-        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_impuesto END AS importe_igv_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_impuesto ELSE 0 END AS importe_igv_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total * a.tipo_cambio ELSE a.importe_total END AS importe_total_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE COALESCE(a.importe_total / NULLIF(a.tipo_cambio, 0), 0) END AS importe_total_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_subtotal * a.tipo_cambio ELSE a.importe_subtotal END AS importe_subtotal_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_subtotal ELSE COALESCE(a.importe_subtotal / NULLIF(a.tipo_cambio, 0), 0) END AS importe_subtotal_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_impuesto * a.tipo_cambio ELSE a.importe_impuesto END AS importe_igv_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_impuesto ELSE COALESCE(a.importe_impuesto / NULLIF(a.tipo_cambio, 0), 0) END AS importe_igv_dolares, " &
         "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE COALESCE(m.cobrado, 0) END AS importe_acuenta_soles, CASE WHEN a.codigo_moneda = '02' THEN COALESCE(m.cobrado, 0) ELSE 0 END AS importe_acuenta_dolares, " &
         "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total - COALESCE(m.cobrado, 0) END AS importe_saldo_soles, " &
         "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS importe_saldo_dolares, " &

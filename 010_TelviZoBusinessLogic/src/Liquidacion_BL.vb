@@ -41,6 +41,7 @@ Public Class Liquidacion_BL
             BE.IdLiquidacion = l.Insertar("INSERT INTO liquidacion (" & Campos & ", idempresa, idauditoria) VALUES (@" & Campos.Replace(", ", ", @") & ", @e, @IdAuditoria)",
                                           Datos.DeBE(BE, "@e", Datos.IdEmpresa()))
             Detalles(l, BE)
+            Pagos(l, BE, BE_Prov)
             l.Confirmar()
         End Using
         Return BE.IdLiquidacion
@@ -53,6 +54,8 @@ Public Class Liquidacion_BL
             If l.Ejecutar("UPDATE liquidacion SET " & String.Join(", ", Campos.Split(","c).Select(Function(c) c.Trim() & " = @" & c.Trim())) & ", idauditoria = @IdAuditoria " &
                           "WHERE idliquidacion = @IdLiquidacion", Datos.DeBE(BE)) = 0 Then Return False
             Detalles(l, BE)
+            l.Ejecutar("DELETE FROM movimiento_provision WHERE idliquidacion = @id", "@id", BE.IdLiquidacion)
+            Pagos(l, BE, BE_Prov)
             l.Confirmar()
         End Using
         Return True
@@ -63,6 +66,12 @@ Public Class Liquidacion_BL
     Private Const CamposDetalle As String = "liquidacion_item, dh, glosa, tipo_cambio, codigo_documento, documento, no_registrado, importe, codigo_moneda, idpersona, tipo_persona, " &
         "centro_costo, codigo_banco, cuenta_banco, cheque, item, secuencia, idprovision, movimiento, cuenta, partida, codigo_concepto, analitico_contable, dtc, idauditoria_cheque_recibo, " &
         "cuenta_nombre, partida_nombre, concepto_nombre, doc, persona, ingreso"
+
+    ''' <summary>The payments of the provisions the settlement settles.</summary>
+    Private Shared Sub Pagos(ByVal l As Datos.Lote, ByVal BE As Liquidacion_BE, ByVal BE_Prov As List(Of Provision_BE.MovimientoBE))
+        If BE_Prov IsNot Nothing Then BE_Prov.ForEach(Sub(m) m.IdLiquidacion = BE.IdLiquidacion)
+        Compensacion_BL.Pagos(l, BE_Prov, "idliquidacion", BE.IdLiquidacion)
+    End Sub
 
     Private Shared Sub Detalles(ByVal l As Datos.Lote, ByVal BE As Liquidacion_BE)
         If BE.Detalles Is Nothing Then Return

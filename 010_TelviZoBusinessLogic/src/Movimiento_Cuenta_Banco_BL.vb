@@ -81,13 +81,15 @@ Public Class Movimiento_Cuenta_Banco_BL
     End Function
 
     ''' <summary>Movements of the account between the dates (or, when Anio is given, of that year and month), of the kind (I/E, "" both),
-    ''' meeting the given SQL filter, with ingreso/egreso split and the voucher's number as comprobante.</summary>
+    ''' meeting the given SQL filter, with ingreso/egreso split, the balance after each movement (from the balance before the start) as campo_calculado
+    ''' and the voucher's number as comprobante.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Anio As Object, ByVal Mes As Object, ByVal Codigo_Banco As Object,
                                                  ByVal Cuenta_Banco As Object, ByVal Ingreso_Egreso As Object, ByVal Filtro As String) As DataTable
         Dim porFecha = CInt(Val(If(Anio, 0))) = 0
         Return Datos.Tabla("SELECT a.codigo_banco, a.cuenta_banco, a.movimiento, a.fecha, a.secuencia, a.cheque, a.codigo_moneda, a.ingreso_egreso, a.descripcion, a.tipo_cambio, " &
             "a.importe, CASE WHEN a.ingreso_egreso = 'I' THEN a.importe ELSE 0 END AS ingreso, CASE WHEN a.ingreso_egreso = 'E' THEN a.importe ELSE 0 END AS egreso, " &
-            "CASE WHEN a.ingreso_egreso = 'I' THEN a.importe ELSE -a.importe END AS campo_calculado, a.codigo_documento, a.documento, d.abreviado || ' ' || COALESCE(a.documento, '') AS doc, " &
+            "COALESCE((SELECT SUM(CASE WHEN x.ingreso_egreso = 'I' THEN x.importe ELSE -x.importe END) FROM movimiento_cuenta_banco x WHERE x.codigo_banco = @b AND x.cuenta_banco = @c AND (x.ingreso_egreso = @ie OR COALESCE(@ie, '') = '') AND x.fecha < @ini), 0) + " &
+            "SUM(CASE WHEN a.ingreso_egreso = 'I' THEN a.importe ELSE -a.importe END) OVER (ORDER BY a.fecha, a.movimiento) AS campo_calculado, a.codigo_documento, a.documento, d.abreviado || ' ' || COALESCE(a.documento, '') AS doc, " &
             "cm.descripcion AS concepto, a.automatico, a.responsable, pr.proyecto, a.idvoucher, v.idauditoria AS idauditoria_vou, " &
             "v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, " &
             "a.flag_contabilizado, a.flag_conciliado, a.idpersona, p.persona, a.codigo_estado, a.idauditoria FROM movimiento_cuenta_banco a " &
@@ -97,6 +99,7 @@ Public Class Movimiento_Cuenta_Banco_BL
             If(porFecha, "(@fi IS NULL OR a.fecha >= @fi) AND (@ff IS NULL OR a.fecha < @ff)", "EXTRACT(YEAR FROM a.fecha) = @a AND (@m = 0 OR EXTRACT(MONTH FROM a.fecha) = @m)") &
             Datos.Filtro(Filtro) & " ORDER BY a.fecha, a.movimiento",
             "@b", CStr(If(Codigo_Banco, "")), "@c", CStr(If(Cuenta_Banco, "")), "@ie", CStr(If(Ingreso_Egreso, "")), "@a", CInt(Val(If(Anio, 0))), "@m", CInt(Val(If(Mes, 0))),
+            "@ini", If(Not porFecha, CType(New Date(CInt(Val(Anio)), Math.Max(1, CInt(Val(If(Mes, 0)))), 1), Object), If(IsDate(FechaIni), CType(CDate(FechaIni).Date, Object), Nothing)),
             "@fi", If(IsDate(FechaIni), CType(CDate(FechaIni).Date, Object), Nothing), "@ff", If(IsDate(FechaFin), CType(CDate(FechaFin).Date.AddDays(1), Object), Nothing))
     End Function
 

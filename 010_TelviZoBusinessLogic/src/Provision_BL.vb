@@ -72,7 +72,7 @@ Public Class Provision_BL
                         ", " & acDet & " AS a_cuenta_detraccion_" & m & ", ABS(a.detraccion_" & m & ") - " & acDet & " AS saldo_detraccion_" & m)
         Next
         Return Datos.Tabla("SELECT a.idprovision, a.fecha, a.fecha AS fecha_documento, a.vencimiento, a.codigo_documento, a.documento, b.abreviado || ' ' || COALESCE(a.documento, '') AS doc, COALESCE(b.flag_notacredito, 'N') AS flag_notacredito, " &
-            "a.idpersona, a.tipo_persona, c.persona, c.numero_identidad, a.codigo_moneda, m.abreviado AS mon, a.tipo_cambio, a.glosa, a.total_soles, a.total_dolares, " &
+            "a.idpersona, a.tipo_persona, c.persona, c.numero_identidad, a.codigo_moneda, m.abreviado AS mon, a.tipo_cambio, COALESCE(a.glosa, '') AS glosa, a.total_soles, a.total_dolares, " &
             "CASE WHEN a.codigo_moneda = '02' THEN a.total_dolares ELSE a.total_soles END AS total, a.detraccion_soles, a.detraccion_dolares, a.fondo_garantia_soles, " &
             "a.fondo_garantia_dolares, pr.proyecto, a.idvoucher, v.idauditoria AS idauditoria_vou, v.voucher, " &
             "v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, " &

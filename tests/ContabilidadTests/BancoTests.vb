@@ -41,6 +41,8 @@ Public Class BancoTests
         Assert.Equal(500D, CDec(ver(ingreso)("ingreso")))
         Assert.Equal(120D, CDec(ver(egreso)("egreso")))
         Assert.Equal(375D, CDec(ver(E.Movimiento)("egreso")))
+        ' The Saldo column is the balance after each movement.
+        Assert.Equal(-495D, CDec(ver(E.Movimiento)("campo_calculado")) - CDec(ver(ingreso)("campo_calculado")))
         Assert.Equal("IN-04-", Left(CStr(ver(ingreso)("comprobante")), 6))
         Assert.Equal(100D, CDec(Movimiento_Cuenta_Banco_BL.Listar_Todos_Cabecera(fecha, fecha, 0, 0, Banco, Dolares, "I", "").Select("movimiento=" & I.Movimiento)(0)("importe")))
         Dim fila = Transferencia_Banco_BL.Listar_Todos(2026, 4).Select("codigo_transferencia=" & codigo)(0)

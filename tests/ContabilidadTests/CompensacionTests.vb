@@ -5,16 +5,16 @@ Public Class CompensacionTests
         Entorno.Iniciar()
     End Sub
 
-    Private Shared Function Provision(ByVal Codigo_Documento As String, ByVal Total As Decimal) As Integer
+    Friend Shared Function Provision(ByVal Codigo_Documento As String, ByVal Total As Decimal, Optional ByVal Glosa As String = "PROVISION") As Integer
         Dim BE As New Provision_BE With {.Codigo_Documento = Codigo_Documento, .Documento = "F001-" & New Random().Next(1, 999999), .IdPersona = 2, .Tipo_Persona = 2,
-            .Fecha = New Date(2026, 5, 10), .Vencimiento = New Date(2026, 6, 10), .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Glosa = "PROVISION", .Total_Soles = Total,
+            .Fecha = New Date(2026, 5, 10), .Vencimiento = New Date(2026, 6, 10), .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Glosa = Glosa, .Total_Soles = Total,
             .Total_Dolares = Math.Round(Total / 3.75D, 2), .A_Pagar = "S"}
         Return Provision_BL.Nuevo(BE, 0, Nothing)
     End Function
 
     <Fact>
     Public Sub Compensa_factura_con_nota_de_credito()
-        Dim factura = Provision("001", 200D), nota = Provision("007", -200D)
+        Dim factura = Provision("001", 200D), nota = Provision("007", -200D, Nothing)
         Dim BE As New Compensacion_BE With {.Fecha = New Date(2026, 5, 20), .Glosa = "COMPENSACION NC", .Importe = 200D, .Tipo_Cambio = 3.75D, .IdPersona = 2, .Tipo_Persona = 2,
             .Codigo_Moneda = "01", .Por_Pagar = "S", .Por_Cobrar = "N", .Detalles = New List(Of Compensacion_BE.DetalleBE)}
         Dim pagos As New List(Of Provision_BE.MovimientoBE)
@@ -35,6 +35,7 @@ Public Class CompensacionTests
         Assert.Equal("CO", Voucher_BL.Obtener_Cabecera(cabecera.IdVoucher).Codigo_Libro)
         Dim saldos = Provision_BL.Listar_Todos_Cabecera(0, 0, "a.idprovision IN (" & factura & "," & nota & ")", False, True, False)
         Assert.All(saldos.Rows.Cast(Of DataRow), Sub(r) Assert.Equal(0D, CDec(r("saldo_total_soles"))))
+        Assert.Equal("", saldos.Select("idprovision=" & nota)(0)("glosa"))
         Assert.Equal(1, Provision_BL.Listar_Todos_Movimientos(factura).Rows.Count)
         Dim fila = Compensacion_BL.Listar_Todos(BE.Fecha, BE.Fecha).Select("idcompensacion=" & id)(0)
         Assert.Equal("CO-05-", Left(CStr(fila("comprobante")), 6))

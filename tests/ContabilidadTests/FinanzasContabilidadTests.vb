@@ -94,6 +94,9 @@ Public Class FinanzasContabilidadTests
         Dim linea = Credito_BL.Listar_Todos_Detalles(id).Select("no_registrado='S'")(0)
         Assert.Equal("1212", linea("cuenta"))
         Assert.Equal(50D, CDec(linea("total_soles")))
+        Dim lista = Credito_BL.Listar_Todos_Cabecera_CRED(BE.Fecha, BE.Fecha, "a.idcredito=" & id).Rows(0)
+        Assert.Equal(13.33D, Math.Round(CDec(lista("importe_dolares")), 2))
+        Assert.Equal("LE-09-", Left(CStr(lista("comprobante")), 6))
     End Sub
 
     <Fact>
@@ -104,7 +107,11 @@ Public Class FinanzasContabilidadTests
             .Codigo_Estado = "01", .Detalles = New List(Of Liquidacion_BE.DetalleBE) From {Linea("4212", "D"), Linea("1041", "H")}}
         Dim Vou As New Voucher_BE With {.Fecha = BE.Fecha, .Anio = 2026, .Mes = 10, .Codigo_Libro = "LI", .Glosa = "LIQ", .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Moneda = "S",
             .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("4212", "D", 80D), VoucherTests.Linea("1041", "H", 80D)}}
-        Dim id = Liquidacion_BL.Nuevo(BE, Nothing, Vou, Nothing)
+        Dim factura = CompensacionTests.Provision("001", 80D)
+        Dim pago As New Provision_BE.MovimientoBE With {.IdProvision = factura, .Codigo_Banco = "", .Cuenta_Banco = "", .Tipo_Pago = "07", .Fecha = BE.Fecha, .Importe = 80D,
+            .Importe_Soles = 80D, .Importe_Dolares = 21.33D, .Tipo_Cambio = 3.75D, .Es_Detraccion = "N"}
+        Dim id = Liquidacion_BL.Nuevo(BE, New List(Of Provision_BE.MovimientoBE) From {pago}, Vou, Nothing)
+        Assert.Equal(0D, CDec(Provision_BL.Listar_Todos_Cabecera(0, 0, "a.idprovision=" & factura, False, True, False).Rows(0)("saldo_total_soles")))
         Assert.True(Vou.IdVoucher > 0)
         Assert.Equal(Vou.IdVoucher, Liquidacion_BL.Obtener_Cabecera(id).IdVoucher)
         Dim haber = Liquidacion_BL.Listar_Todos_Detalles(id).Select("dh='H'")(0)
