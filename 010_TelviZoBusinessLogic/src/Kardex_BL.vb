@@ -8,7 +8,7 @@ Public Class Kardex_BL
 
     Friend Const Cabecera As String = "SELECT a.idkardex, a.idempresa, a.idalmacen, al.almacen, a.codigo_documento, a.numero_serie, a.numero_documento, " &
         "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha, a.fecha_traslado, a.idmovimiento, " &
-        "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, a.codigo_moneda, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
+        "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, COALESCE(NULLIF(a.nombre, ''), (SELECT pp.persona FROM persona pp WHERE pp.idpersona = a.idpersona)) AS persona, a.codigo_moneda, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
         "a.idkardex_referencia, a.idkardex_origen, a.idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, " &
         "a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, a.flag_recepcionado, a.obs_recepcionado, " &
         "a.flag_consignacion, a.flag_impreso, a.folio, a.glosa, a.codigo_estado, e.estado, a.idvoucher, a.usuario_creador, a.idauditoria, " &
@@ -298,11 +298,12 @@ Public Class Kardex_BL
         Return Datos.Ejecutar("UPDATE kardex SET flag_impreso = 'S' WHERE idkardex = @k", "@k", Id(IdKardex)) > 0
     End Function
 
-    ''' <summary>Stock of each product in the warehouse (stock, and cantidad as its callers read it): R (real, all documents) or D (available: less the active separations).</summary>
+    ''' <summary>Stock of each product in the warehouse (stock, and cantidad as its callers read it): R (real, all documents) or D (available: less the active separations);
+    ''' warehouse 0: one row per product, its stock in all the warehouses.</summary>
     Public Function StockActual(Optional ByVal TipoStock As Object = "R", Optional ByVal IdAlmacen As Object = 0) As DataTable
-        Return Datos.Tabla("SELECT x.*, x.stock AS cantidad FROM (SELECT d.codigo_producto, k.idalmacen, " & Stock & " - CASE WHEN @t = 'D' THEN COALESCE((SELECT SUM(s.cantidad) FROM separacion_stock_detalle s " &
+        Return Datos.Tabla(If(Id(IdAlmacen) = 0, "SELECT x.codigo_producto, 0 AS idalmacen, SUM(x.stock) AS stock, SUM(x.stock) AS cantidad", "SELECT x.*, x.stock AS cantidad") & " FROM (SELECT d.codigo_producto, k.idalmacen, " & Stock & " - CASE WHEN @t = 'D' THEN COALESCE((SELECT SUM(s.cantidad) FROM separacion_stock_detalle s " &
             "JOIN separacion_stock c ON c.idseparacion = s.idseparacion WHERE c.codigo_estado = '01' AND s.codigo_producto = d.codigo_producto AND c.idalmacen = k.idalmacen), 0) ELSE 0 END AS stock " &
-            Movs & " AND (@a = 0 OR k.idalmacen = @a) GROUP BY d.codigo_producto, k.idalmacen) x", "@t", CStr(If(TipoStock, "R")), "@a", Id(IdAlmacen))
+            Movs & " AND (@a = 0 OR k.idalmacen = @a) GROUP BY d.codigo_producto, k.idalmacen) x" & If(Id(IdAlmacen) = 0, " GROUP BY x.codigo_producto", ""), "@t", CStr(If(TipoStock, "R")), "@a", Id(IdAlmacen))
     End Function
 
     Public Shared Function buscarStock(ByVal Codigo_Producto As Object, ByVal IdAlmacen As Object) As Decimal
@@ -350,12 +351,17 @@ Public Class Kardex_BL
 
     ''' <summary>Exits (guides) with quantities not yet invoiced; Filtro is given SQL over the header (alias a).</summary>
     Public Shared Function salidasPorFacturar(ByVal IdAlmacen As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla(Cabecera & " AND a.tipo_movimiento = 'S' AND a.codigo_estado <> '05' AND (@a = 0 OR a.idalmacen = @a) AND EXISTS (SELECT 1 FROM detalle_kardex x " &
-                           "WHERE x.idkardex = a.idkardex AND x.cantidad > x.cantidad_facturada)" & Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
+        Return Datos.Tabla(Cabecera & PorFacturar & Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
     End Function
 
+    Private Const PorFacturar As String = " AND a.tipo_movimiento = 'S' AND a.codigo_estado <> '05' AND (@a = 0 OR a.idalmacen = @a) AND EXISTS (SELECT 1 FROM detalle_kardex x " &
+        "WHERE x.idkardex = a.idkardex AND x.cantidad > x.cantidad_facturada)"
+
+    ''' <summary>The same guides with the order their lines serve (rc: idpedido), which the wholesale screen's filter and lines read.</summary>
     Public Shared Function salidasPorFacturarMayorista(ByVal IdAlmacen As Object, ByVal Filtro As Object) As DataTable
-        Return salidasPorFacturar(IdAlmacen, Filtro)
+        Return Datos.Tabla("SELECT a.*, rc.idpedido, (SELECT p.comentario FROM pedido p WHERE p.idpedido = rc.idpedido) AS comentario FROM (" & Cabecera & PorFacturar & ") a " &
+                           "LEFT JOIN (SELECT x.idkardex, MAX(x.idpedido) AS idpedido FROM detalle_kardex x GROUP BY x.idkardex) rc ON rc.idkardex = a.idkardex WHERE 1 = 1" &
+                           Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
     End Function
 
     ''' <summary>Marks the lines of the purchase order's entries as served: each order line's cantidad_atendida is the quantity received.</summary>

@@ -169,8 +169,9 @@ Public Class MotorPromociones_BL
                             ByVal TBProductos2 As DataTable, ByVal TBFormaPago As DataTable) As Boolean
         Using l As New Datos.Lote()
             Dim p = Datos.DeBE(BE, "@usuario", Datos.Usuario(), "@FECHA_FIN", If(BE.FECHA_FIN.Year < 1753, Nothing, CObj(BE.FECHA_FIN)),
+                               "@FECHA_INICIO", If(BE.FECHA_INICIO.Year < 1753, Nothing, CObj(BE.FECHA_INICIO)),
                                "@CODIGO_ESTADO", If(String.IsNullOrEmpty(BE.CODIGO_ESTADO), "01", BE.CODIGO_ESTADO))
-            Const Campos As String = "idtipo_promocion = @IDTIPO_PROMOCION, descripcion = @DESCRIPCION, glosa = @GLOSA, fecha_fin = @FECHA_FIN, codigo_estado = @CODIGO_ESTADO, " &
+            Const Campos As String = "idtipo_promocion = @IDTIPO_PROMOCION, descripcion = @DESCRIPCION, glosa = @GLOSA, fecha_inicio = COALESCE(@FECHA_INICIO, fecha_inicio), fecha_fin = @FECHA_FIN, codigo_estado = @CODIGO_ESTADO, " &
                 "porc_descuento_minimo = @PORC_DESCUENTO_MINIMO, precio_oferta = @PRECIO_OFERTA, topemaximo = @TOPEMAXIMO, cantidad_ticket_maximo = @CANTIDAD_TICKET_MAXIMO, " &
                 "cantidad_pago = @CANTIDAD_PAGO, cantidad_compra = @CANTIDAD_COMPRA, cantidad_minima_unidades = @CANTIDAD_MINIMA_UNIDADES, " &
                 "onomastico_cantidad_items_maximo = @ONOMASTICO_CANTIDAD_ITEMS_MAXIMO, codigo_producto = @CODIGO_PRODUCTO, flag_inafecto = COALESCE(@flag_inafecto, 'N'), usuario = @usuario"

@@ -17,10 +17,9 @@ Public Class Pedidos_BL
         "LEFT JOIN persona_local l ON l.idpersona = a.idpersona AND l.secuencia = a.idlocal WHERE 1 = 1"
 
     Private Const Detalle As String = "SELECT a.idpedido, a.secuencia, a.codigo_padre, a.codigo_producto, COALESCE(a.producto, pr.producto) AS producto, COALESCE(a.sku_cliente, '') AS sku_cliente, " &
-        "a.cantidad, a.cantidad_atendida, a.cantidad_atendida AS atendido_almacen, a.cantidad - a.cantidad_atendida AS diferencia, a.precio_unitario, a.precio_bruto, a.precio_publico, a.porcentaje_descuento, a.descuento, " &
+        "a.cantidad, a.cantidad_atendida, a.cantidad_atendida AS atendido_almacen, a.precio_unitario, a.precio_bruto, a.precio_publico, a.porcentaje_descuento, a.descuento, " &
         "a.porcentaje_impuesto, a.importe, a.importe AS importes, a.importe_neto, a.importe_impuesto, a.importe_total, a.flag_inafecto, 'N' AS flag_titulo, 0 AS idoferta, 0 AS precio_titulo, " &
-        "COALESCE(a.obs, '') AS obs, a.flag_gasto_envio, a.codigo_estado, pr.codigo_unimed, pr.codigo_unimed AS unidad_medida, b.idempresa, b.idsucursal, b.idalmacen, " &
-        "COALESCE((SELECT SUM(s.saldo) FROM almacen_saldo s WHERE s.codigo_producto = a.codigo_producto AND s.idalmacen = b.idalmacen), 0) AS stock, " &
+        "COALESCE(a.obs, '') AS obs, a.flag_gasto_envio, a.codigo_estado, pr.codigo_unimed, pr.codigo_unimed AS unidad_medida, b.idempresa, b.idsucursal, b.idalmacen, 0 AS tipo_interface, " &
         "a.cantidad + COALESCE((SELECT SUM(s.saldo) FROM almacen_saldo s WHERE s.codigo_producto = a.codigo_producto AND s.idalmacen = b.idalmacen), 0) AS ""StockDisponible"" " &
         "FROM pedido_detalle a JOIN pedido b ON b.idpedido = a.idpedido LEFT JOIN producto pr ON pr.codigo_producto = a.codigo_producto"
 
