@@ -11,6 +11,27 @@ INSERT INTO mb_demo.caracteristica_item (iditem, idcaracteristica, item, abrevia
 VALUES (280201, 2802, 'CRUDO', 'CR', '01'), (280202, 2802, 'BLANCO', 'BL', '01'), (280203, 2802, 'NEGRO', 'NG', '01')
 ON CONFLICT DO NOTHING;
 
+-- The finished product editor (ProductoTerminadoEdit): the VIGENCIA item its disabled combo fixes (1405), the GENERO
+-- item its check refuses (1408), the size and colour characteristics its finders filter on; the fabric editor keeps
+-- the categories TELAS and HILADO.
+INSERT INTO mb_demo.caracteristica (idcaracteristica, caracteristica, identificador, flag_planificacion, codigo_estado)
+VALUES (2803, 'GENERO', 'GENERO', 'N', '01'), (2804, 'TALLAS PT', 'TALLAS PT', 'N', '01'), (2805, 'COLORES PT', 'COLORES PT', 'N', '01')
+ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.caracteristica_item (iditem, idcaracteristica, item, abreviado, codigo_estado)
+VALUES (1405, 30, 'VIGENTE', 'VIG', '01'), (1406, 2803, 'HOMBRE', 'H', '01'), (1407, 2803, 'MUJER', 'M', '01'), (1408, 2803, 'SIN GENERO', 'SG', '01'),
+    (280401, 2804, 'S', 'S', '01'), (280402, 2804, 'M', 'M', '01'), (280403, 2804, 'L', 'L', '01'),
+    (280501, 2805, 'ROJO', 'RJ', '01'), (280502, 2805, 'AZUL', 'AZ', '01')
+ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.familia_categoria (idcategoria, categoria, abreviado, secuencia_categoria, flag_categoria_comercial, idsegmento_sunat)
+VALUES (3, 'TELAS', '30', 30, 'N', 1), (4, 'HILADO', '40', 40, 'N', 1)
+ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.familia_linea (idcategoria, idlinea, linea, abreviado, secuencia_linea, idfamilia_sunat)
+SELECT v.c, 1, v.l, '001', 1, 1 FROM (VALUES (3, 'TEJIDO PLANO'), (4, 'ALGODON')) AS v(c, l)
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.familia_linea f WHERE f.idcategoria = v.c AND f.idlinea = 1);
+INSERT INTO mb_demo.familia_sublinea (idcategoria, idlinea, idsublinea, sublinea, abreviado, secuencia_sublinea, idclase_sunat)
+SELECT v.c, 1, 1, v.s, '01', 1, 1 FROM (VALUES (3, 'JERSEY'), (4, 'PEINADO')) AS v(c, s)
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.familia_sublinea f WHERE f.idcategoria = v.c AND f.idlinea = 1 AND f.idsublinea = 1);
+
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
     (5069, 'iditem', 'item', 'Items', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'''),
     (5208, 'iditem', 'item', 'Items', 'SELECT i.iditem, i.item, i.abreviado, i.idcaracteristica, c.identificador FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE i.codigo_estado = ''01'''),

@@ -19,7 +19,7 @@ Partial Public Class ProductoAviosEdit
             If Not String.IsNullOrEmpty(codigo) Then
                 BE = Producto_BL.Obtener(codigo)
                 IdAuditoria = If(codigo = Id_Registro, BE.IdAuditoria, 0)
-                If codigo = Id_Registro Then txtCodigo.EditValue = BE.Codigo_Producto
+                If codigo = Id_Registro Then txtGenerico.EditValue = BE.Codigo_Producto
                 txtDescripcion.EditValue = BE.Producto
                 txtProducto2.EditValue = BE.Producto2
                 cbUnidadMedida.EditValue = BE.Codigo_UniMed
@@ -55,7 +55,7 @@ Partial Public Class ProductoAviosEdit
     End Sub
 
     Private Sub btnGrabar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGrabar.ItemClick
-        Dim codigo = CStr(If(txtCodigo.EditValue, ""))
+        Dim codigo = CStr(If(txtGenerico.EditValue, ""))
         If codigo = "" OrElse CStr(txtDescripcion.EditValue) = "" Then
             AlertControl1.Show(Me, "Denegado", "Debe ingresar el codigo y la descripcion", "", My.Resources.problema)
             Exit Sub

@@ -353,7 +353,7 @@ Public Class Producto_BL
     End Function
 
     Public Shared Function nuevaTela(ByVal BE As Producto_BE) As Boolean
-        Return Guardar(BE, Not validarCodigoExiste(BE.Codigo_Producto))
+        Return Guardar(BE, Not validarCodigoExiste(BE.Codigo_Producto), True)
     End Function
 
     Public Shared Function nuevoHijoTelas(ByVal BE As Producto_BE) As Boolean
