@@ -91,7 +91,7 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (86, 'Salida de Mercaderia', 70, 'SalidaProductos', 16, 21),
 (87, 'Transferencias Consignacion', 70, 'TransferenciasConsignacion', 17, 21),
 (88, 'Ventas Formas Pago', 70, 'VentasFormasPago', 18, 21),
-(89, 'Ventas por Vendedor', 70, 'VentasVendedorRDCDetalle', 19, 21),
+(89, 'Ventas por Vendedor', 70, 'VentasVendedorRDCDetalle', 19, 30),
 (90, 'PromedioSerie', 70, 'PromedioSerie', 20, 21),
 (91, 'VentaRapidaNuevaNCLocal', 70, 'VentaRapidaNuevaNCLocal', 21, 21),
 (92, 'VentaRapidaNuevaNCRemoto', 70, 'VentaRapidaNuevaNCRemoto', 22, 21),
@@ -436,5 +436,5 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
 (9501, 'id_registro', 'glosa', 'Tomas de Inventario', 'SELECT t.codigo_inventario AS id_registro, t.fecha, t.codigo_almacen, al.almacen, t.glosa FROM toma_inventario t LEFT JOIN almacen al ON CAST(al.idalmacen AS varchar(20)) = t.codigo_almacen WHERE t.codigo_estado <> ''05'''),
 (9502, 'codigo_movimiento_caja', 'documento', 'Documentos por cobrar', 'SELECT c.idtransaccion AS codigo_movimiento_caja, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.importe_total - c.importe_acuenta AS pendiente FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.importe_acuenta < c.importe_total AND c.codigo_documento NOT IN (''003'', ''069'')'),
-(9503, 'idtransaccion', 'documento', 'Ventas', 'SELECT c.idtransaccion, c.idtransaccion AS codigo_movimiento_caja, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.codigo_documento, c.numero_serie, c.numero_documento, c.flag_docmanual, c.tipo_cambio AS tipocambio FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.codigo_documento NOT IN (''003'', ''069'')')
+(9503, 'idtransaccion', 'documento', 'Ventas', 'SELECT c.idtransaccion, c.idtransaccion AS codigo_movimiento_caja, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.codigo_documento, c.numero_serie, c.numero_documento, c.flag_docmanual, c.tipo_cambio AS tipocambio, c.codigo_documento AS codigo_documento_ref, c.numero_documento AS documento_ref, c.numero_serie AS serie_ref, c.flag_docmanual AS flag_docmanual_ref FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.codigo_documento NOT IN (''003'', ''069'')')
 ON CONFLICT (idbusqueda) DO NOTHING;

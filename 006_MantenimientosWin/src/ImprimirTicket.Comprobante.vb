@@ -15,7 +15,7 @@ Namespace Global.SPM
         ''' <summary>The DigestValue of the signed XML of the sale document Idtransaccion ("" if there is none).</summary>
         Public Function getValorResumen(ByVal Idtransaccion As Object, Optional ByVal Conexion As String = "") As String
             Dim cab = TelviZo.BusinessLogic.Documento_Transaccion_BL.Obtener_Cabecera(Idtransaccion)
-            Dim xml As String = XmlFirmado(Idtransaccion, Prefijo(cab), CInt(cab.Numero_Serie), CLng(cab.Numero_Documento))
+            Dim xml As String = XmlFirmado(Idtransaccion, LetrasSerie(cab), CInt(cab.Numero_Serie), CLng(cab.Numero_Documento))
             If xml Is Nothing Then Return ""
             Dim doc As New System.Xml.XmlDocument()
             doc.Load(xml)
@@ -31,7 +31,7 @@ Namespace Global.SPM
         Public Sub getSetImage(ByVal Idtransaccion As Object, ByVal Ruta As String, Optional ByVal Conexion As String = "")
             Dim m As Match = Regex.Match(Path.GetFileNameWithoutExtension(Ruta.Replace("\", "/")), "^([A-Za-z]*)(\d+)-(\d+)$")
             If Not m.Success Then Throw New ArgumentException("La ruta no nombra un comprobante: " & Ruta)
-            Dim xml As String = XmlFirmado(Idtransaccion, Prefijo(TelviZo.BusinessLogic.Documento_Transaccion_BL.Obtener_Cabecera_Light(Idtransaccion)), CInt(m.Groups(2).Value), CLng(m.Groups(3).Value))
+            Dim xml As String = XmlFirmado(Idtransaccion, LetrasSerie(TelviZo.BusinessLogic.Documento_Transaccion_BL.Obtener_Cabecera_Light(Idtransaccion)), CInt(m.Groups(2).Value), CLng(m.Groups(3).Value))
             If xml Is Nothing Then Throw New FileNotFoundException("No existe el XML firmado del comprobante " & m.Value)
             Using imagen As System.Drawing.Image = New GenerarXML().fnHash(xml, Path.GetFileName(xml))
                 ' Saved through a stream, so the path's backslashes are read as the program's other file calls read them.
@@ -44,9 +44,14 @@ Namespace Global.SPM
         End Sub
 
         ''' <summary>The letters of the document's series (documento_serie.serie: F001 gives "F", FC01 "FC"; "" when it has none).</summary>
-        Private Shared Function Prefijo(ByVal cab As TelviZo.BusinessEntities.Documento_Transaccion_BE) As String
+        Private Shared Function LetrasSerie(ByVal cab As TelviZo.BusinessEntities.Documento_Transaccion_BE) As String
             Dim series As DataTable = TelviZo.BusinessLogic.Documento_Serie_BL.Lista_CB(cab.Codigo_Documento, "a.numero_serie = " & CInt(cab.Numero_Serie), 0)
             Return If(series.Rows.Count = 0, "", Regex.Match(If(series.Rows(0)("serie").ToString(), ""), "^[A-Za-z]*").Value)
+        End Function
+
+        ''' <summary>The series as SUNAT writes it: four characters, the letters and the number (F001, FC01).</summary>
+        Private Shared Function SerieSunat(ByVal Prefijo As String, ByVal Serie As Integer) As String
+            Return Prefijo & Right(Format(Serie, "000"), Math.Max(4 - Prefijo.Length, 1))
         End Function
 
         ''' <summary>The sale's signed XML: the one in the XML folder, else the one SPM makes now from the sale (Nothing when it can't).</summary>
@@ -70,7 +75,7 @@ Namespace Global.SPM
             Dim tipo As String = If(doc IsNot Nothing AndAlso Not String.IsNullOrEmpty(doc.Codigo_Tributario), doc.Codigo_Tributario, Right(cab.Codigo_Documento, 2))
             If Prefijo = "" Then Prefijo = If(tipo = "01", "F", "B")
             Dim ruc As String = ConfigurationManager.AppSettings("ruc_empresa")
-            Dim numeroSunat As String = Prefijo & Right(Format(Serie, "000"), Math.Max(4 - Prefijo.Length, 1)) & "-" & Numero
+            Dim numeroSunat As String = SerieSunat(Prefijo, Serie) & "-" & Numero
             Dim nombre As String = ruc & "-" & tipo & "-" & numeroSunat
             Dim identidad As String = If(cab.Identidad, "")
             Dim tipoIdentidad As String = If(String.IsNullOrEmpty(cab.Tipo_Identidad_Sunat), If(identidad.Length = 11, "6", If(identidad.Length = 8, "1", "0")), cab.Tipo_Identidad_Sunat)
@@ -87,6 +92,15 @@ Namespace Global.SPM
                     f(14) = "1001" : f(15) = n(cab.Importe_Total - cab.Importe_IGV - cab.Importe_Inafecto) : f(16) = "1002" : f(17) = n(cab.Importe_Inafecto)
                     f(19) = "0" : f(21) = "0" : f(22) = n(cab.Importe_Total) : f(25) = "PEN" : f(26) = "2.1" : f(27) = "2.0"
                     f(45) = If(cab.Direccion_Entrega, "") : f(56) = n(cab.Importe_Descuento) : f(58) = "0"
+                    If (tipo = "07" OrElse tipo = "08") AndAlso cab.IdTransaccion_Origen > 0 Then
+                        ' A note names the document it modifies (its SUNAT number and type) and, as the POS note returns lines, the kind 07.
+                        Dim refe = TelviZo.BusinessLogic.Documento_Transaccion_BL.Obtener_Cabecera_Light(cab.IdTransaccion_Origen)
+                        Dim refDoc = TelviZo.BusinessLogic.Documento_BL.Obtener(refe.Codigo_Documento)
+                        f(24) = If(refDoc IsNot Nothing AndAlso Not String.IsNullOrEmpty(refDoc.Codigo_Tributario), refDoc.Codigo_Tributario, Right(refe.Codigo_Documento, 2))
+                        Dim refPrefijo As String = LetrasSerie(refe)
+                        f(23) = SerieSunat(If(refPrefijo = "", If(f(24) = "01", "F", "B"), refPrefijo), refe.Numero_Serie) & "-" & refe.Numero_Documento
+                        f(9) = "07" : f(13) = "DEVOLUCION POR ITEM"
+                    End If
                 End If
                 Dim cantidad As Decimal = If(d.Cantidad = 0, 1, d.Cantidad)
                 f(28) = CStr(i) : f(29) = d.Codigo_Producto : f(30) = If(String.IsNullOrEmpty(d.Producto), d.Codigo_Producto, d.Producto) : f(31) = Format(d.Cantidad, "0.##")

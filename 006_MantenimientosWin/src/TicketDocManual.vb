@@ -1,7 +1,7 @@
 Imports System.Configuration
 
 ''' <summary>Asks whether the credit note is issued electronically or on a manual (pre-printed) form: FlagDocManual "N" or
-''' "S", and the document code of each kind (settings doc_notacredito / doc_notacredito_manual). Tag "1" when chosen.</summary>
+''' "S", and the document code of each kind (settings doc_notacredito / doc_notacredito_manual; 069 where IsFacElectronica is "1"). Tag "1" when chosen.</summary>
 Public Class TicketDocManual
 
     Public Property FlagDocManual As String = "N"
@@ -9,7 +9,9 @@ Public Class TicketDocManual
 
     Private Sub Elegir(ByVal Manual As Boolean)
         FlagDocManual = If(Manual, "S", "N")
-        Codigo_documento = ConfigurationManager.AppSettings(If(Manual, "doc_notacredito_manual", "doc_notacredito"))
+        ' A store with electronic invoicing issues the electronic credit note (069), as FacturaBoletaDocManual issues 067/068.
+        Codigo_documento = If(Not Manual AndAlso ConfigurationManager.AppSettings("IsFacElectronica") = "1", "069",
+                              ConfigurationManager.AppSettings(If(Manual, "doc_notacredito_manual", "doc_notacredito")))
         Me.Tag = "1"
         Me.Close()
     End Sub

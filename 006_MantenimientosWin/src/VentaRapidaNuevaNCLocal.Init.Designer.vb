@@ -113,15 +113,12 @@ Partial Class VentaRapidaNuevaNCLocal
         Me.barDockControlRight.Manager = Me.BarManager1
         Me.Bar1.BarName = "Bar1"
         Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnVendedor), New DevExpress.XtraBars.LinkPersistInfo(Me.btnCliente), New DevExpress.XtraBars.LinkPersistInfo(Me.btnVistaPrevia), New DevExpress.XtraBars.LinkPersistInfo(Me.BarLargeButtonItem3), New DevExpress.XtraBars.LinkPersistInfo(Me.BarLargeButtonItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.BarLargeButtonItem2), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir), New DevExpress.XtraBars.LinkPersistInfo(Me.btnImprimir)})
+        Me.Bar1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnVendedor), New DevExpress.XtraBars.LinkPersistInfo(Me.btnCliente), New DevExpress.XtraBars.LinkPersistInfo(Me.btnVistaPrevia), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSalir), New DevExpress.XtraBars.LinkPersistInfo(Me.btnImprimir)})
         Me.Bar1.Text = "Bar1"
         Me.btnVendedor.Caption = "Vendedor"
         Me.btnCliente.Caption = "Cliente"
         Me.btnVistaPrevia.Caption = "Vista Previa"
-        Me.BarLargeButtonItem3.Caption = "Large Button Item3"
-        Me.BarLargeButtonItem1.Caption = "Large Button Item1"
         Me.lbTipoCambio.Caption = "Tipo Cambio"
-        Me.BarLargeButtonItem2.Caption = "Large Button Item2"
         Me.btnSalir.Caption = "Salir"
         Me.btnImprimir.Caption = "Imprimir"
         Me.lbTienda.Caption = "Tienda"

@@ -12,7 +12,8 @@ Public Class DocumentoVenta_BL
         "c.importe_inafecto, c.importe_icbper, c.igv_adelantado, c.porcentaje_descuento, c.codigo_estado, c.codigo_banco, c.cuenta_banco, c.idvendedor, c.idvendedor AS codigo_vendedor, " &
         "c.codigo_cajero_venta, c.motivo_anulacion, c.codigo_documento_ref, c.documento_ref, c.idtransaccion_referencia, c.codigo_movimiento_caja_ref, c.flag_docmanual, " &
         "c.flag_pos, c.flag_notacredito, c.tipo_notacredito, c.flag_venta_personal, c.flag_venta_credito, c.flag_enviado, c.flag_dscto_precio, c.codigo_movimiento_sep, c.idcanal, " &
-        "c.idpromocion, c.puntos_ganados, c.tipo_venta AS tipoventa, c.referencia, c.idmotivo_manual, c.motivo_sunat, c.tipo_cambio_venta, c.usuario_creacion, c.idauditoria " &
+        "c.idpromocion, c.puntos_ganados, c.tipo_venta AS tipoventa, c.referencia, c.idmotivo_manual, c.motivo_sunat, c.tipo_cambio_venta, c.usuario_creacion, c.idauditoria, " &
+        "c.idsucursal AS sucursal_origen, (SELECT s.flag_matricial FROM m_sucursales s WHERE s.idsucursal = c.idsucursal) AS flag_matricial " &
         "FROM cabecera_documento c LEFT JOIN documento d ON d.codigo_documento = c.codigo_documento) c"
 
     Friend Const Lineas As String = "SELECT d.idtransaccion, d.secuencia, d.codigo_producto, COALESCE(p.producto, d.producto) AS producto, COALESCE(p.producto, d.producto) AS descripcion, p.codigo_unimed, p.codigo_marca, " &
@@ -342,10 +343,11 @@ Public Class DocumentoVenta_BL
                            "@ImporteDscto, @ImporteDscto1, @ImporteDscto2, @IdMotor, @IdMotor2, @Importe_SubTotal, @Importe_Impuesto, @Importe_Total, @IMPORTE_ICBPER, " &
                            "@Costo_Unitario, @Codigo_Vendedor, @Glosa_Descuento, COALESCE(@flag_inafecto, 'N'), COALESCE(@flag_icbper, 'N'), @flag_consignacion, " &
                            "@flag_dscto_preferencial, @idliquidacion, @codigo_unimed_sunat, @codigoGS1)", Datos.DeBE(d, "@id", id, "@n", n))
-                ' a credit note returns the quantities to the document it refers to
-                If BE.Codigo_Movimiento_Caja_Ref > 0 AndAlso BE.Flag_notacredito = "S" Then
+                ' a credit note returns the quantities to the document it refers to (the POS note names it in Idtransaccion_referencia)
+                Dim ref = If(BE.Codigo_Movimiento_Caja_Ref > 0, BE.Codigo_Movimiento_Caja_Ref, BE.Idtransaccion_referencia)
+                If ref > 0 AndAlso BE.Flag_notacredito = "S" Then
                     l.Ejecutar("UPDATE detalle_documento SET cantidad_devuelta = cantidad_devuelta + @c WHERE idtransaccion = @ref AND codigo_producto = @p",
-                               "@c", d.Cantidad, "@ref", BE.Codigo_Movimiento_Caja_Ref, "@p", d.Codigo_Producto)
+                               "@c", d.Cantidad, "@ref", ref, "@p", d.Codigo_Producto)
                 End If
             Next
         End If

@@ -357,8 +357,9 @@ Public Class Documento_Transaccion_BL
         Return Datos.Tabla(Cartera & Datos.Filtro(Filtro) & ") a ORDER BY a.idtransaccion")
     End Function
 
+    ''' <summary>The credit notes of the period, the POS ones (flag_pos 'S', noted in the sale's flag_notacredito) with the others.</summary>
     Public Shared Function traerTiposNC(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(Cartera & " AND c.flag_notacredito = 'S'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento",
+        Return Datos.Tabla(Cartera.Replace("WHERE a.flag_pos = 'N'", "WHERE 1 = 1") & " AND (c.flag_notacredito = 'S' OR a.flag_notacredito = 'S')" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento",
                            "@ini", FechaIni, "@fin", FechaFin)
     End Function
 

@@ -98,6 +98,8 @@ Public Class PantallasPuntoVentaTests
             End Using
         End Using
         Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion_referencia = @id AND flag_notacredito = 'S'", "@id", id)))
+        ' The sale's line keeps what was returned, so it can't be returned twice.
+        Assert.Equal(1D, CDec(Ejecutar("SELECT cantidad_devuelta FROM detalle_documento WHERE idtransaccion = @id", "@id", id)))
     End Sub
 
     ''' <summary>The advance deposited at a register (IngresoCaja, as DepositosGarantiasEdit opens it): saved, then its receipt goes to the

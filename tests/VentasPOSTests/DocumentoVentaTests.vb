@@ -24,6 +24,16 @@ Public Class DocumentoVentaTests
         Assert.Equal(id, DocumentoVenta_BL.ObtenerCabecera_Documento("03", leido.Numero_Documento, leido.Numero_Serie, "CODIGO_ESTADO<>'05'").Idtransaccion)
     End Sub
 
+    ''' <summary>A POS credit note (as VentaRapidaNuevaNCLocal saves it: flag_pos, the sale in Idtransaccion_referencia) is listed by Reg. Doc. Ventas.</summary>
+    <Fact>
+    Public Sub Nota_de_credito_del_punto_de_venta_se_lista_en_el_registro()
+        Dim vendida = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
+        Dim nota = Venta.Nueva(-59, Today, "0001")
+        nota.Codigo_Documento = "07" : nota.Flag_notacredito = "S" : nota.Idtransaccion_referencia = vendida
+        Dim id = DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
+        Assert.Equal(1, Documento_Transaccion_BL.traerTiposNC(Today, Today, "1=1").Select("idtransaccion=" & id).Length)
+    End Sub
+
     <Fact>
     Public Sub Documento_sin_serie_no_se_graba()
         Dim BE = Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10))
