@@ -157,6 +157,8 @@ INSERT INTO mb_demo.modulo_comercial (idmodulo, idzona, idarea, modulo) OVERRIDI
 INSERT INTO mb_demo.canal (idcanal, canal, abreviado) OVERRIDING SYSTEM VALUE VALUES (1, 'MAYORISTA', 'MAY'), (2, 'TIENDAS', 'TDA'), (3, 'E-COMMERCE', 'ECO') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.vendedor (codigo_vendedor, vendedor, abreviado, documento_identidad, flag_repartidor, idzona) OVERRIDING SYSTEM VALUE
     VALUES (1, 'VENDEDOR MAYORISTA', 'VMAY', '40000001', 'S', 1) ON CONFLICT DO NOTHING;
+-- The seller's commission per unit sold of the demo jeans (producto.comision, which Comisiones pays on cash sales).
+UPDATE mb_demo.producto SET comision = 2 WHERE codigo_producto IN ('1000100001', '1000100002') AND comision = 0;
 -- The store's seller (persona 3), whom the point of sale and the cash income pick from the same seller finder.
 INSERT INTO mb_demo.vendedor (codigo_vendedor, vendedor, abreviado, documento_identidad, idpersona, flag_mayorista) OVERRIDING SYSTEM VALUE
     VALUES (3, 'PEREZ GOMEZ JUAN', 'JPEREZ', '12345678', 3, 'N') ON CONFLICT DO NOTHING;

@@ -347,8 +347,8 @@ Public Class Documento_Transaccion_BL
         Return Datos.Tabla("SELECT l.codigo_producto, p.producto, p.codigo_unimed, u.unidad_medida, p.comision, " &
             "SUM(CASE WHEN " & Contado & " THEN s.signo * l.cantidad ELSE 0 END) AS cantidad_contado, SUM(CASE WHEN " & Credito & " THEN s.signo * l.cantidad ELSE 0 END) AS cantidad_credito, " &
             "SUM(s.signo * (CASE WHEN l.importe_total = 0 THEN l.cantidad ELSE 0 END + COALESCE(l.cantidad_regalo, 0))) AS cantidad_promocion, " &
-            "SUM(s.signo * (l.cantidad + COALESCE(l.cantidad_regalo, 0))) AS cantidad_total, SUM(CASE WHEN " & Contado & " THEN s.signo * l.importe_total ELSE 0 END) AS importe_contado, " &
-            "SUM(CASE WHEN " & Credito & " THEN s.signo * l.importe_total ELSE 0 END) AS importe_credito, CAST(0 AS numeric(18,2)) AS importe_promocion, SUM(s.signo * l.importe_total) AS importe_total " &
+            "SUM(s.signo * (l.cantidad + COALESCE(l.cantidad_regalo, 0))) AS cantidad_total, SUM(CASE WHEN " & Contado & " THEN l.importe_total ELSE 0 END) AS importe_contado, " &
+            "SUM(CASE WHEN " & Credito & " THEN l.importe_total ELSE 0 END) AS importe_credito, CAST(0 AS numeric(18,2)) AS importe_promocion, SUM(l.importe_total) AS importe_total " &
             "FROM cabecera_documento c JOIN (SELECT codigo_documento, CASE WHEN flag_notacredito = 'S' THEN -1 ELSE 1 END AS signo FROM documento WHERE flag_venta = 'S') s " &
             "ON s.codigo_documento = c.codigo_documento JOIN detalle_documento l ON l.idtransaccion = c.idtransaccion LEFT JOIN forma_pago f ON f.codigo_forpag = c.codigo_forpag " &
             "LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto LEFT JOIN unidad_medida u ON u.codigo_unimed = p.codigo_unimed WHERE c.codigo_estado <> '05' " &

@@ -71,15 +71,41 @@ Public Class MayoristaTests
         Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 1, .Idzona = 1, .Observacion = "RUTA PRUEBA"})
         Assert.False(OrdenDistribucion_BL.aprobacionLogisticaOD(od))
         Assert.True(OrdenDistribucion_BL.activarOD(od))
+        ' The liquidation screens (101, 114) pick the seller's orders in state 06.
+        Assert.Equal("06", OrdenDistribucion_BL.listaCabecerasPorFecha(Today, Today, 1).Select("iddistribucion = " & od)(0)("codigo_estado"))
         Dim guia As New Kardex_BE With {.IdAlmacen = 2, .IdMovimiento = 2, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .IdPersona = 3,
             .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 5}})}
         Dim idk = Kardex_BL.Nuevo(guia, Nothing, Nothing, Nothing, Nothing)
         Dim antes = New DespachoDistribucion_BL().Llenar11(Today, Today)
         Assert.True(OrdenDistribucion_BL.actualizaKardexConNuevaOD(0, od, idk, "N"))
         Assert.Equal(idk, CInt(OrdenDistribucion_BL.obtenerDetalle(od).Rows(0)("idkardex")))
+        ' Análisis de Distribución filters the orders' guides by date as a.fecha between 'yyyyMMdd' and 'yyyyMMdd'.
+        Dim dia = Today.ToString("yyyyMMdd")
+        Dim salida = Kardex_BL.analisisLiquidacionPorOD(0, " a.fecha between  '" & dia & "' and '" & dia & "'").Select("iddistribucion = " & od)
+        Assert.Equal({"1. SALIDA", "5"}, {CStr(salida(0)("tipo_movimiento")), CDec(salida(0)("cantidad")).ToString("0")})
         Assert.True(OrdenDistribucion_BL.aprobacionLogisticaOD(od))
         Assert.Equal(antes + 5D, New DespachoDistribucion_BL().Llenar11(Today, Today))
         Assert.False(OrdenDistribucion_BL.anular(od, 0))
+    End Sub
+
+    ''' <summary>A letter of exchange of 118 to the business customer 15 (it has no payment form); its id.</summary>
+    Private Shared Function Letra() As Integer
+        Return Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "035", .Numero_Serie = 1, .Fecha_Documento = Today,
+            .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 15, .Codigo_Moneda = "01", .Importe_Total = 118})
+    End Function
+
+    <Fact>
+    Public Sub Cuenta_corriente_del_cliente_da_sus_letras_a_credito()
+        Dim id = Letra()
+        Assert.Equal("CREDITO", Documento_Transaccion_BL.estadoCuentaPorPersona(15, Today, Today, "").Select("idtransaccion = " & id)(0)("forma_pago"))
+    End Sub
+
+    <Fact>
+    Public Sub Resumen_de_ventas_no_cuenta_las_letras()
+        Assert.True(Letra() > 0)
+        Dim ventas = resumenVentaBL.listaVentasPorFecha(Today, Today, 1, 0)
+        Assert.True(ventas.Rows.Count > 0)
+        Assert.Empty(ventas.Select("abreviado = 'LET'"))
     End Sub
 
     <Fact>

@@ -1,0 +1,45 @@
+''' <summary>The point of sale's reports over the day's quick sales: payment forms (88), products sold (79) and the seller's commissions (104).</summary>
+Public Class ReportesPuntoVentaTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    Private Shared Function Importe(ByVal Forma As String) As Decimal
+        Return CDec(If(Documento_Transaccion_BL.VentasFormasPago(Today, Today).Select("codigo_forma_pagoventa = '" & Forma & "'").Select(Function(r) r("importe")).FirstOrDefault(), 0D))
+    End Function
+
+    <Fact>
+    Public Sub Ventas_formas_pago_cuenta_los_pagos_de_la_caja()
+        Dim efectivo = Importe("001"), visa = Importe("002")
+        DocumentoVenta_BL.NuevoComercial(Venta.Nueva(50, Today, "0001", Venta.Pago("001", "01", 20), Venta.Pago("002", "01", 30)), Nothing, Nothing)
+        Assert.Equal(efectivo + 20D, Importe("001"))
+        Assert.Equal(visa + 30D, Importe("002"))
+    End Sub
+
+    <Fact>
+    Public Sub Productos_vendidos_entre_horas_dan_stock_clase_y_hora()
+        Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10)), Nothing, Nothing)
+        Dim documento = DocumentoVenta_BL.ObtenerCabecera(id, "").Documento
+        ' The screen sends the hours as two digits ("00" to "23").
+        Dim fila = ConsultasVentasCaja_BL.ProductosVendidosDetallado(0, Today, Today, "00", "23").Select("documento = '" & documento & "'").Single()
+        Assert.Equal("ROPA", fila("categoria"))
+        Assert.False(IsDBNull(fila("stock_fecha")) OrElse IsDBNull(fila("fecha_hora_creacion")))
+        Assert.Equal(1, ConsultasVentasCaja_BL.ProductosVendidosResumen(0, Today, Today, "00", "23").Select("codigo_producto = '" & Venta.Producto & "' AND marca IS NOT NULL").Length)
+    End Sub
+
+    <Fact>
+    Public Sub Comisiones_del_vendedor_cuentan_sus_ventas_al_contado()
+        Dim antes = UnidadesContado()
+        Dim BE = Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10))
+        BE.Idvendedor = 3
+        DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+        Assert.Equal(antes + 1D, UnidadesContado())
+    End Sub
+
+    ''' <summary>The units of the demo product that seller 3 (the store's seller) sold cash today.</summary>
+    Private Shared Function UnidadesContado() As Decimal
+        Return CDec(If(Documento_Transaccion_BL.ComisionesPorVendedorPorFechas(3, Today, Today).Select("codigo_producto = '" & Venta.Producto & "'").Select(Function(r) r("cantidad_contado")).FirstOrDefault(), 0D))
+    End Function
+
+End Class
