@@ -124,6 +124,7 @@ Public Class Principal
             Case "Man_Centro_Costo_Contable_Edit"
                 pantalla.IdPlanContable = Plan_Contable_BL.traerIDPlanContablePorEmpresaPorAnio()
                 pantalla.Anio = Now.Year
+                Return Elegir(pantalla, Busqueda.CentrosCosto, False)
             Case "VentaTortevexDet"
                 pantalla.fecha = Now.ToShortDateString()
                 pantalla.idsucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))
@@ -136,6 +137,8 @@ Public Class Principal
                 pantalla.TBValesXAplicarTemporada = New DataTable
                 pantalla.BEParametrosPuntos = New ParametrosPuntos_BL().traerParametros()
                 pantalla.TBFormaPagoVenta = New FormaPagoComercial_BL().Listar_Todos()
+                pantalla.TBLiquidaciones = New Liquidaciones_BL().traerProductosVigentes(ConfigurationManager.AppSettings("idsucursal"))
+                pantalla.TBPromociones = New MotorPromociones_BL().TraerCampaniasVigentes()
             Case "InventarioEdit"
                 Return Elegir(pantalla, Busqueda.TomasInventario, True)
             Case "Tran_Cuentas_x_Cobrar_DetalleDoc"
@@ -151,6 +154,7 @@ Public Class Principal
         TomasInventario = 9501
         DocumentosPorCobrar = 9502
         Ventas = 9503
+        CentrosCosto = 9504
     End Enum
 
     ''' <summary>

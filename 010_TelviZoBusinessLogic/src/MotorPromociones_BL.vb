@@ -169,8 +169,9 @@ Public Class MotorPromociones_BL
                             ByVal TBProductos2 As DataTable, ByVal TBFormaPago As DataTable) As Boolean
         Using l As New Datos.Lote()
             Dim p = Datos.DeBE(BE, "@usuario", Datos.Usuario(), "@FECHA_FIN", If(BE.FECHA_FIN.Year < 1753, Nothing, CObj(BE.FECHA_FIN)),
+                               "@FECHA_INICIO", If(BE.FECHA_INICIO.Year < 1753, Nothing, CObj(BE.FECHA_INICIO)),
                                "@CODIGO_ESTADO", If(String.IsNullOrEmpty(BE.CODIGO_ESTADO), "01", BE.CODIGO_ESTADO))
-            Const Campos As String = "idtipo_promocion = @IDTIPO_PROMOCION, descripcion = @DESCRIPCION, glosa = @GLOSA, fecha_fin = @FECHA_FIN, codigo_estado = @CODIGO_ESTADO, " &
+            Const Campos As String = "idtipo_promocion = @IDTIPO_PROMOCION, descripcion = @DESCRIPCION, glosa = @GLOSA, fecha_inicio = COALESCE(@FECHA_INICIO, fecha_inicio), fecha_fin = @FECHA_FIN, codigo_estado = @CODIGO_ESTADO, " &
                 "porc_descuento_minimo = @PORC_DESCUENTO_MINIMO, precio_oferta = @PRECIO_OFERTA, topemaximo = @TOPEMAXIMO, cantidad_ticket_maximo = @CANTIDAD_TICKET_MAXIMO, " &
                 "cantidad_pago = @CANTIDAD_PAGO, cantidad_compra = @CANTIDAD_COMPRA, cantidad_minima_unidades = @CANTIDAD_MINIMA_UNIDADES, " &
                 "onomastico_cantidad_items_maximo = @ONOMASTICO_CANTIDAD_ITEMS_MAXIMO, codigo_producto = @CODIGO_PRODUCTO, flag_inafecto = COALESCE(@flag_inafecto, 'N'), usuario = @usuario"
@@ -318,6 +319,13 @@ Public Class MotorPromociones_BL
                            "@dia", Date.Today, "@emp", Id(IdEmpresa), "@suc", Id(IdSucursal))
     End Function
 
+    ''' <summary>The campaigns in force under which a sale records its discounts (the quick sale's TBPromociones, detalle_documento_descuento):
+    ''' idcampania and the kind of discount each takes (flag_vale, flag_puntos, flag_dscto_preferencial).</summary>
+    Public Function TraerCampaniasVigentes() As DataTable
+        Return Datos.Tabla("SELECT idcampania, campania, flag_vale, flag_puntos, flag_dscto_preferencial FROM campania_venta WHERE codigo_estado = '01' " &
+                           "AND @dia BETWEEN fecha_inicio AND fecha_fin ORDER BY idcampania", "@dia", Date.Today)
+    End Function
+
     ''' <summary>The combos of the promotions in force at the branch.</summary>
     Public Function TraerDetalleCombos(ByVal IdEmpresa As Object, ByVal IdSucursal As Object) As DataTable
         Return Datos.Tabla("SELECT m.idmotor AS IDMOTOR, m.descripcion AS DESCRIPCION, c.secuencia AS SECUENCIA, c.codigo_producto1 AS CODIGO_PRODUCTO1, c.codigo_producto2 AS CODIGO_PRODUCTO2, " &
@@ -396,7 +404,7 @@ Public Class MotorPromociones_BL
             "FROM (SELECT c.idtransaccion AS IDTRANSACCION, COALESCE(c.documento, CAST(c.numero_documento AS varchar(20))) AS NUMERO_DOCUMENTO, c.fecha_documento AS FECHA_DOCUMENTO, " &
             "c.fecha_creacion AS FECHA_CREACION, c.importe_subtotal AS IMPORTE_SUBTOTAL, c.importe_impuesto AS IMPORTE_IGV, c.importe_total AS IMPORTE_TOTAL, s.sucursal AS SUCURSAL, " &
             "v.persona AS VENDEDOR, c.nombre AS NOMBRES, c.idsucursal AS IDSUCURSAL FROM cabecera_documento c LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal " &
-            "LEFT JOIN persona v ON v.idpersona = c.idvendedor WHERE c.codigo_estado <> '05' AND EXISTS (SELECT 1 FROM detalle_documento d WHERE d.idtransaccion = c.idtransaccion " &
+            "LEFT JOIN (SELECT codigo_vendedor, vendedor AS persona FROM vendedor) v ON v.codigo_vendedor = c.idvendedor WHERE c.codigo_estado <> '05' AND EXISTS (SELECT 1 FROM detalle_documento d WHERE d.idtransaccion = c.idtransaccion " &
             "AND d.importe_descuento > 0 AND COALESCE(d.idmotor, 0) = 0)) a WHERE 1 = 1" & Datos.Filtro(Cadena_Where) & " ORDER BY a.FECHA_CREACION")
     End Function
 

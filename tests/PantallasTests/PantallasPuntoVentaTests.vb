@@ -81,7 +81,6 @@ Public Class PantallasPuntoVentaTests
             Assert.Equal("PEREZ GOMEZ JUAN", Ctl(pantalla, "DockPanel2").Text)
             Assert.Equal(4, Ctl(pantalla, "rgTipoNotaCredito").Properties.Items.Count)
             Dim lineas As DataTable = Ctl(pantalla, "GridControl1").DataSource
-            Console.WriteLine("DBG " & Ctl(pantalla, "busGeneral").TipoBusqueda.ToString() & " " & String.Join(",", lineas.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)))
             Assert.Equal(Venta.Producto, lineas.Rows(0)("codigo_producto"))
             Dim vista = Ctl(pantalla, "GridView2")
             vista.FocusedRowHandle = 0
@@ -98,6 +97,8 @@ Public Class PantallasPuntoVentaTests
             End Using
         End Using
         Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion_referencia = @id AND flag_notacredito = 'S'", "@id", id)))
+        ' The sale's line keeps what was returned, so it can't be returned twice.
+        Assert.Equal(1D, CDec(Ejecutar("SELECT cantidad_devuelta FROM detalle_documento WHERE idtransaccion = @id", "@id", id)))
     End Sub
 
     ''' <summary>The advance deposited at a register (IngresoCaja, as DepositosGarantiasEdit opens it): saved, then its receipt goes to the
