@@ -65,9 +65,9 @@ Public Class Almacen_BL
         Return Kardex_BL.StockA(Codigo_Producto, IdAlmacen)
     End Function
 
-    ''' <summary>Stock of each product of the warehouse (codigo_producto, producto, stock).</summary>
+    ''' <summary>Stock of each product of the warehouse (codigo_producto, producto, stock, and as cantidad for the transfer import).</summary>
     Public Shared Function consultarStockPorAlmacen(ByVal IdAlmacen As Object) As DataTable
-        Return Datos.Tabla("SELECT d.codigo_producto, p.producto, " & Kardex_BL.Stock & " AS stock FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
+        Return Datos.Tabla("SELECT d.codigo_producto, p.producto, " & Kardex_BL.Stock & " AS stock, " & Kardex_BL.Stock & " AS cantidad FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
                            "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE k.codigo_estado <> '05' AND k.idalmacen = @a " &
                            "GROUP BY d.codigo_producto, p.producto ORDER BY d.codigo_producto", "@a", Kardex_BL.Id(IdAlmacen))
     End Function
