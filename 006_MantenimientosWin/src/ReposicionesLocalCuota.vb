@@ -89,6 +89,7 @@ Public Class ReposicionesLocalCuota
 
     Public Sub Nuevo()
         Dim frm As New ReposicionesLocalCuotaEdit
+        frm.flag_nuevo = True
         frm.ShowDialog()
         ' The list is reloaded after the dialog closes, whether or not anything was saved.
         Actualizar()
