@@ -178,9 +178,6 @@ INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, flag_requ
 -- and its series in the demo branch, which the requirement screens ask for
 INSERT INTO mb_demo.documento_serie (codigo_documento, numero_serie, serie, idsucursal, idempresa, numero_actual, numero_items, abreviado, flag_predeterminado, tipo_impresion)
     VALUES ('RQ', 1, 'RQ01', 1, 1, 0, 30, 'REQ', 'S', 'A4') ON CONFLICT DO NOTHING;
--- The product finder of Transformación (eBusqueda_Nuevo.TODOS): every active product with its unit
-INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
-    (148, 'codigo_producto', 'producto', 'Productos', 'SELECT a.codigo_producto, a.producto, a.codigo_unimed FROM producto a WHERE a.codigo_estado = ''01''') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.tipo_cola (idtipocola, descripcion) VALUES (1, 'PEDIDOS'), (2, 'TRANSFERENCIAS'), (3, 'REPOSICIONES');
 INSERT INTO mb_demo.separacion_tipo (idseparacion_tipo, separacion_tipo) VALUES (1, 'RESERVA PARA CLIENTE'), (2, 'RESERVA PARA EVENTO'), (3, 'RESERVA PARA TIENDA');
 INSERT INTO mb_demo.tipo_localizacion (idtipo_localizacion, tipo_localizacion, nivel) VALUES (1, 'PAIS', 1), (2, 'DEPARTAMENTO', 2), (3, 'PROVINCIA', 3), (4, 'DISTRITO', 4);

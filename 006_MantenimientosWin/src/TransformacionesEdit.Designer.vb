@@ -641,7 +641,7 @@ Partial Class TransformacionesEdit
         Me.cboProducto1.Size = New System.Drawing.Size(385, 24)
         Me.cboProducto1.TabIndex = 1
         Me.cboProducto1.Tabla = Nothing
-        Me.cboProducto1.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.TODOS
+        Me.cboProducto1.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.PRODUCTO_TODOS
         Me.cboProducto1.VerRegistro = False
         '
         'gcProductos1
@@ -809,7 +809,7 @@ Partial Class TransformacionesEdit
         Me.cboProducto2.Size = New System.Drawing.Size(383, 24)
         Me.cboProducto2.TabIndex = 1
         Me.cboProducto2.Tabla = Nothing
-        Me.cboProducto2.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.TODOS
+        Me.cboProducto2.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.PRODUCTO_TODOS
         Me.cboProducto2.VerRegistro = False
         '
         'gcProductos2
