@@ -90,13 +90,16 @@ Public Class ConsultasStock_BL
                            "@e", Kardex_BL.Id(IdEmpresa), "@p", If(Texto(Codigo_Producto) = "", "*", Texto(Codigo_Producto)))
     End Function
 
-    ''' <summary>Movements of the products in the dates with the running balance (opening balance included) and average cost.</summary>
+    ''' <summary>Movements of the products in the dates with the running balance (opening balance included), the unit cost of each entry and the average cost.</summary>
     Private Shared Function Movimientos(Desde As Date, Hasta As Date, IdAlmacen As Object, Codigo_Producto As String, Moneda As Object) As DataTable
         Dim costo = If(Texto(Moneda) = "002", "d.costo_movimientod", "d.costo_movimiento")
         Return Datos.Tabla("SELECT * FROM (SELECT k.fecha, k.idkardex, d.secuencia, al.almacen, m.movimiento_almacen, k.codigo_documento, " &
             "CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS guia, k.glosa, k.nombre AS razon_social, d.codigo_producto AS Codigo, " &
             "p.producto AS Producto, CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS Ingresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS Salidas, " &
             "SUM(" & Signo & ") OVER (PARTITION BY k.idalmacen, d.codigo_producto ORDER BY k.fecha, k.idkardex, d.secuencia) AS saldo, " & costo & " / NULLIF(d.cantidad, 0) AS Costo, " &
+            "CASE WHEN k.tipo_movimiento = 'E' THEN " & costo & " / NULLIF(d.cantidad, 0) END AS COSTO_COMPRA_UNITARIO, SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -" & costo & " ELSE " & costo & " END) " &
+            "OVER (PARTITION BY k.idalmacen, d.codigo_producto ORDER BY k.fecha, k.idkardex, d.secuencia) / NULLIF(SUM(" & Signo & ") OVER (PARTITION BY k.idalmacen, d.codigo_producto " &
+            "ORDER BY k.fecha, k.idkardex, d.secuencia), 0) AS precio_promedio, " &
             "CASE WHEN k.tipo_movimiento = 'E' THEN " & costo & " ELSE 0 END AS cIngresos, CASE WHEN k.tipo_movimiento = 'S' THEN " & costo & " ELSE 0 END AS cSalidas, " &
             "k.idorden AS OC, k.idot AS OT, k.codigo_documento_factura || ' ' || COALESCE(k.numero_documento_factura, '') AS DocTributo, k.idtransaccion AS DocVenta, " &
             "ao.almacen AS AlmOrigen, ad.almacen AS AlmTrans FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN almacen al ON al.idalmacen = k.idalmacen " &
