@@ -95,13 +95,14 @@ Public Class Varios_BL
             "@f", CDate(If(Fecha, Now)).Date.AddDays(1).AddSeconds(-1), "@v", CDec(Val(If(Valor, 0))))
     End Function
 
-    ''' <summary>Transfers between warehouses in the dates: each exit with the entry that received it.</summary>
+    ''' <summary>Transfers between warehouses in the dates: each exit with the entry that received it, their warehouses by name.</summary>
     Public Shared Function TransferenciaEntreAlmacenes(ByVal IdAlmacen As Integer, ByVal Desde As Object, ByVal Hasta As Object) As DataTable
-        Return Datos.Tabla("SELECT k1.idalmacen AS almacen1, CAST(k1.numero_serie AS varchar(10)) || '-' || CAST(k1.numero_documento AS varchar(20)) AS doc1, k1.fecha AS fecha1, " &
-            "(SELECT SUM(d.cantidad) FROM detalle_kardex d WHERE d.idkardex = k1.idkardex) AS unidades1, k2.idalmacen AS almacen2, " &
+        Return Datos.Tabla("SELECT a1.almacen AS almacen1, CAST(k1.numero_serie AS varchar(10)) || '-' || CAST(k1.numero_documento AS varchar(20)) AS doc1, k1.fecha AS fecha1, " &
+            "(SELECT SUM(d.cantidad) FROM detalle_kardex d WHERE d.idkardex = k1.idkardex) AS unidades1, a2.almacen AS almacen2, " &
             "CAST(k2.numero_serie AS varchar(10)) || '-' || CAST(k2.numero_documento AS varchar(20)) AS doc2, k2.fecha AS fecha2, " &
             "(SELECT SUM(d.cantidad) FROM detalle_kardex d WHERE d.idkardex = k2.idkardex) AS unidades2, k1.idkardex AS idpartida, k1.idauditoria, k1.codigo_estado FROM kardex k1 " &
-            "LEFT JOIN kardex k2 ON k2.idkardex_referencia = k1.idkardex WHERE k1.tipo_movimiento = 'S' AND k1.idalmacen_destino IS NOT NULL " &
+            "LEFT JOIN kardex k2 ON k2.idkardex_referencia = k1.idkardex LEFT JOIN almacen a1 ON a1.idalmacen = k1.idalmacen LEFT JOIN almacen a2 ON a2.idalmacen = k2.idalmacen " &
+            "WHERE k1.tipo_movimiento = 'S' AND k1.idalmacen_destino IS NOT NULL " &
             "AND (@a = 0 OR k1.idalmacen = @a) AND k1.fecha >= @desde AND k1.fecha < @hasta ORDER BY k1.fecha",
             "@a", IdAlmacen, "@desde", CDate(If(Desde, Date.MinValue)).Date, "@hasta", CDate(If(Hasta, Now)).Date.AddDays(1))
     End Function
