@@ -132,3 +132,14 @@ INSERT INTO mb_demo.producto (codigo_producto, producto, nombre_producto, abrevi
     VALUES ('10001000', 'JEAN CLASICO', 'JEAN CLASICO', 'JEAN CLASICO', '01', 1, 1, 1, 1, 1, 'S', 0, 1, 1, 'ROPA', 'PANTALONES', 'JEANS', 'CLASICO', 'TELVIZO',
     'UNIDAD', 'VERANO', 'BASICA', 'NACIONAL', 89.90) ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.producto_caracteristica (codigo_producto, idcaracteristica, iditem) VALUES ('1000100001', 17, 1), ('1000100001', 18, 3), ('1000100002', 17, 2), ('1000100002', 18, 4);
+-- The demo's opening stock: 1,000 units of each product sold at the registers, in the main warehouse and the store, as one opening
+-- entry each (kardex) and their running balances (almacen_saldo), which the registers' stock checks read.
+WITH k AS (INSERT INTO mb_demo.kardex (idempresa, idalmacen, codigo_documento, fecha, idmovimiento, tipo_movimiento, nombre, codigo_moneda, tipo_cambio_almacen, glosa, codigo_estado)
+           SELECT 1, a, '007', timestamp '2025-01-01', 5, 'E', 'SALDO INICIAL', '01', 3.75, 'SALDO INICIAL DE LA DEMOSTRACION', '01' FROM unnest(ARRAY[1, 2]) a
+           RETURNING idkardex)
+INSERT INTO mb_demo.detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, precio_unitario, costo_movimiento, costo_movimientod)
+    SELECT k.idkardex, ROW_NUMBER() OVER (PARTITION BY k.idkardex ORDER BY p.codigo_producto), p.codigo_producto, p.codigo_unimed, 1000, 10, 10000, 10000 / 3.75
+    FROM k CROSS JOIN mb_demo.producto p WHERE p.codigo_producto IN ('1000100001', '1000100002', '2000100001');
+INSERT INTO mb_demo.almacen_saldo (idalmacen, codigo_producto, saldo, fecha)
+    SELECT a, p, 1000, timestamp '2025-01-01' FROM unnest(ARRAY[1, 2]) a CROSS JOIN unnest(ARRAY['1000100001', '1000100002', '2000100001']) p
+    ON CONFLICT (idalmacen, codigo_producto) DO UPDATE SET saldo = mb_demo.almacen_saldo.saldo + EXCLUDED.saldo;
