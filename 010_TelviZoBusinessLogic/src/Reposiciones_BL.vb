@@ -21,7 +21,7 @@ Public Class Reposiciones_BL
 
     ''' <summary>One row per product line with its header (the lists of transfers by store, central and follow-up).</summary>
     Private Const Lineas As String = "SELECT a.idreposicion, a.fecha_emision, a.fecha_vence, t.tipo, ao.almacen AS almacen_origen, ad.almacen AS almacen_destino, a.glosa, " &
-        "a.codigo_estado, e.estado, a.estado_envio_cola AS CODIGO_ESTADO_COLA, ec.estado AS ESTADO_COLA, d.iditem, d.codigo_producto, p.producto, " &
+        "a.codigo_estado, e.estado, COALESCE(a.estado_envio_cola, '') AS CODIGO_ESTADO_COLA, ec.estado AS ESTADO_COLA, d.iditem, d.codigo_producto, p.producto, " &
         "d.codigo_producto AS codigo_producto_conversion, p.codigo_unimed AS unidad_medida, d.cantidad AS cantidad_solicitada, d.cantidad_atendida AS cantidad, " &
         "d.cantidad_despachada, d.cantidad_entregada, a.idalmacen_origen, a.idalmacen_destino, ad.idsucursal AS idsucursal_destino, a.idtipo, " &
         "COALESCE(l.idpersona, 0) AS idpersona, a.idkardex_origen AS idkardex, a.idauditoria, 'TRF-' || CAST(a.idreposicion AS varchar(10)) AS documento " &
