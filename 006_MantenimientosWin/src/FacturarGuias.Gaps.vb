@@ -336,6 +336,7 @@ Partial Public Class FacturarGuias
                 AlertControl1.Show(Me, "Nuevo Doc. Venta", "Se grabo el Doc. Venta", "Ok", My.Resources.ok)
                 txtNumero_documento.EditValue = ""
                 actualizar()
+                Serie()
 
             End If
 

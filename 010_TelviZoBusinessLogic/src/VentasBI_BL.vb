@@ -1,5 +1,6 @@
 ''' <summary>Sales analyses (pivot screens DM*): every line sold, with its product's brand (g), category (f), line (h), season (x) and
-''' branch (d, j) at hand, so that the screens' given filter texts apply; credit notes count negative (factor -1).</summary>
+''' branch (d, j) at hand, so that the screens' given filter texts apply; credit notes count negative (factor -1 on their quantities and
+''' cost; their amounts are stored negative).</summary>
 Public Class VentasBI_BL
 
     Friend Const Lineas As String = "SELECT a.*, g.marca, f.categoria, h.linea, x.item AS temporada, d.sucursal, d.sucursal AS punto_emision, d.idcanal, " &
@@ -9,8 +10,8 @@ Public Class VentasBI_BL
         "l.secuencia, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, p.codigo_padre, p.codigo_marca, p.codigo_categoria AS idcategoria, p.codigo_linea AS idlinea, " &
         "p.sublinea, p.coleccion, p.color, p.talla, p.origen, p.codigo_unimed AS unidad_medida, p.codigotemporada, p.codigo_barras, " &
         "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS factor, l.cantidad * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS cantidad, l.precio_unitario, " &
-        "l.porcentaje_descuento AS porc_descuento, l.importe_descuento, (l.importe_subtotal) * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_subtotal, " &
-        "l.importe_impuesto * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_impuesto, l.importe_total * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_total, " &
+        "l.porcentaje_descuento AS porc_descuento, l.importe_descuento, l.importe_subtotal, " &
+        "l.importe_impuesto, l.importe_total, " &
         "l.costo_unitario, l.cantidad * l.costo_unitario * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS costo_venta FROM detalle_documento l " &
         "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
         "LEFT JOIN persona pe ON pe.idpersona = c.idpersona WHERE c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h) a " &
