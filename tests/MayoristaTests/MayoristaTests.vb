@@ -31,6 +31,15 @@ Public Class MayoristaTests
     End Function
 
     <Fact>
+    Public Sub Factura_con_el_numero_que_ofrece_su_serie_la_mueve_al_siguiente()
+        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today, .IdPersona = 3,
+            .Codigo_Moneda = "01", .Codigo_ForPag = "001", .Porc_Impuesto = 18, .Importe_Total = 118}
+        BE.Numero_Documento = Documento_Serie_BL.traerSerie("001", 1, 0).NumeroActual + 1
+        Assert.True(Documento_Transaccion_BL.Nuevo(BE) > 0)
+        Assert.Equal(BE.Numero_Documento, Documento_Serie_BL.traerSerie("001", 1, 0).NumeroActual)
+    End Sub
+
+    <Fact>
     Public Sub Pedido_se_registra_se_envia_a_aprobar_se_aprueba_y_se_anula()
         Dim BL As New Pedidos_BL, BE = Pedido()
         Dim filtro = "a.idpedido = " & BE.IDPEDIDO

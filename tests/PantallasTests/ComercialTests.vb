@@ -175,7 +175,31 @@ Public Class ComercialTests
             Ctl(pantalla, "busMovimiento").Codigo = "2"
             pantalla.configuraMovimiento()
             Assert.False(Ctl(pantalla, "cboSucursal").Enabled)
+            ' Choosing the company filters the order's lines by their company's column.
+            Ctl(pantalla, "cboEmpresas").EditValue = 1
+            Assert.Equal("[idempresa]=1", Ctl(pantalla, "gvDetalle").Columns("idempresa").FilterInfo.FilterString)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub BandejaDeAprobacionMuestraLasLineasDelPedidoConSuStock()
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 3, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IMPORTE_TOTAL = 118,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118}})}
+        Assert.True(New Pedidos_BL().nuevo(BE))
+        Try
+            Using pantalla As New BandejaAprobacionPedidos
+                pantalla.Show()
+                Ctl(pantalla, "gcCabecera").DataSource = New Pedidos_BL().traerPedidos(Nothing, Nothing, "a.idpedido = " & BE.IDPEDIDO)
+                pantalla.verDetalleInicio()
+                Assert.Null(Campo(pantalla, "msg_error"))
+                Dim linea = CType(Campo(pantalla, "TBDet"), DataTable).Rows(0)
+                Dim stock = New Kardex_BL().StockActual("", 0).Select("codigo_producto = '1000100001'").Single()("cantidad")
+                Assert.Equal(CInt(stock) + 2, linea("stock"))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+        End Try
     End Sub
 
     <Fact>

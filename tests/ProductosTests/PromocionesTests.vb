@@ -8,7 +8,7 @@ Public Class PromocionesTests
     <Fact>
     Public Sub Promocion_del_motor_vigente_en_la_sucursal()
         Dim BL As New MotorPromociones_BL
-        Dim BE As New MotorPromociones_BE With {.DESCRIPCION = "PROMO PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01", .FECHA_FIN = Date.Today.AddDays(3)}
+        Dim BE As New MotorPromociones_BE With {.DESCRIPCION = "PROMO PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01", .FECHA_INICIO = Date.Today.AddDays(-2), .FECHA_FIN = Date.Today.AddDays(3)}
         Dim Parametros = BL.TraerParametros(0)
         Dim p = Parametros.NewRow()
         p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_CATEGORIAS") = "S"
@@ -25,6 +25,7 @@ Public Class PromocionesTests
         Assert.Equal(20D, hoy.CATEGORIASLINEAS.Single().DESCUENTO)
         Assert.DoesNotContain(BL.TraerPromocionesDelDiaPorSucursal("1", "2"), Function(x) x.IDMOTOR = BE.IDMOTOR)
         Dim fila = BL.TraerTodos(Date.Today, Date.Today).Select("IDMOTOR = " & BE.IDMOTOR)(0)
+        Assert.Equal(Date.Today.AddDays(-2), CDate(fila("FECHA_INICIO")))
         Assert.True(BL.Anula(fila("IDMOTOR"), fila("IDAUDITORIA")))
         Assert.DoesNotContain(BL.TraerPromocionesDelDiaPorSucursal("1", "1"), Function(x) x.IDMOTOR = BE.IDMOTOR)
     End Sub

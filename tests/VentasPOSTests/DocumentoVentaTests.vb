@@ -40,4 +40,19 @@ Public Class DocumentoVentaTests
         Assert.Equal(fila("costo_unitario"), fila("Costo_Unitario_Cocinado"))
     End Sub
 
+    <Fact>
+    Public Sub Nota_de_credito_se_resta_de_su_venta_en_el_analisis()
+        Dim vendida = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), Nothing, Nothing)
+        ' The credit note as VentaRapidaNuevaNCLocal writes it: its amounts negative, its quantity positive.
+        Dim nota = Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118))
+        nota.Codigo_Documento = "07" : nota.Flag_notacredito = "S"
+        nota.Importe_Total = -118 : nota.Importe_SubTotal = -100 : nota.Importe_Impuesto = -18
+        nota.Detalles(0).Importe_Total = -118 : nota.Detalles(0).Importe_SubTotal = -100 : nota.Detalles(0).Importe_Impuesto = -18
+        Dim id = DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
+        Dim filas = VentasBI_BL.AnalisisVentas(Today, Today, "a.idtransaccion IN (" & vendida & ", " & id & ")", 0).Rows.Cast(Of DataRow)()
+        Assert.Equal(2, filas.Count())
+        Assert.Equal(0D, filas.Sum(Function(r) CDec(r("importe_total"))))
+        Assert.Equal(0D, filas.Sum(Function(r) CDec(r("cantidad"))))
+    End Sub
+
 End Class
