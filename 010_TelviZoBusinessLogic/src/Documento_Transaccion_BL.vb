@@ -53,7 +53,7 @@ Public Class Documento_Transaccion_BL
                                                  Optional ByVal Cancelados As Boolean = False, Optional ByVal Con_Saldo As Boolean = False, Optional ByVal Todos As Boolean = False,
                                                  Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False) As DataTable
         Dim saldo = If(Con_Saldo, " WHERE a.saldo <> 0", If(Cancelados, " WHERE a.saldo = 0", ""))
-        Return Datos.Booleano(Datos.Tabla("SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, s.centro_costo, 0 AS puntos_aplicados, " &
+        Return Datos.Booleano(Datos.Tabla("SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, x.flag_percepcion, x.importe_percepcion, s.centro_costo, 0 AS puntos_aplicados, " &
                            "COALESCE((SELECT MAX(y.idvoucher_cobranza) FROM movimiento_documento y WHERE y.idtransaccion = a.idtransaccion AND y.codigo_estado <> '05'), 0) AS idvoucher_cobranza, " &
                            "COALESCE((SELECT k.flag_cerrado FROM libro_contable_cierre k JOIN libro_contable_detalle l ON l.codigo_libro = k.codigo_libro " &
                            "AND l.concepto = 'REGISTRO DE VENTAS' WHERE k.anio = EXTRACT(YEAR FROM a.fecha_documento) AND k.mes = EXTRACT(MONTH FROM a.fecha_documento) LIMIT 1), 'N') AS flag_periodo_cerrado FROM (" &
@@ -135,11 +135,11 @@ Public Class Documento_Transaccion_BL
                 "fecha_vencimiento, idpersona, tipo_persona, nombre, identidad, tipo_identidad_sunat, direccion, direccion_entrega, codigo_moneda, tipo_cambio, codigo_forpag, " &
                 "porcentaje_impuesto, importe_subtotal, importe_impuesto, importe_descuento, importe_inafecto, importe_total, porcentaje_descuento, codigo_estado, codigo_banco, cuenta_banco, " &
                 "idvendedor, documento_ref, idtransaccion_referencia, glosa, comentario, idvoucher, iddistribucion, idproyecto, numero_unico, flag_afecta_inventario, flag_consignacion, " &
-                "flag_pos, flag_enviado, usuario_creacion, maquina_creacion, idauditoria) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
+                "flag_pos, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
                 "@doc, @Fecha_Documento, @Fecha_Vencimiento, @IdPersona, @Tipo_Persona, @Nombre, @RucCliente, @Tipo_Identidad_Sunat, @Direccion, @Direccion_Entrega, @Codigo_Moneda, " &
                 "@Tipo_Cambio, @Codigo_ForPag, @Porc_Impuesto, @Importe_SubTotal, @Importe_IGV, @Importe_Descuento, @Importe_Inafecto, @Importe_Total, @Porc_Descuento, @Codigo_Estado, " &
                 "@Codigo_Banco, @Cuenta_Banco, @IdVendedor, @Documento_Referencia, @IdTransaccion_Origen, @Glosa, @Comentario, @IdVoucher, @IdDistribucion, @IdProyecto, @Numero_Unico, " &
-                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', @usuario, @maquina, @IdAuditoria)",
+                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria)",
                 Datos.DeBE(BE, "@doc", Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
             Lineas(l, BE, BEMovimientos)
             ' The series moves on to the number used, as the POS sale's does.
@@ -178,7 +178,8 @@ Public Class Documento_Transaccion_BL
                 "identidad = @RucCliente, direccion = @Direccion, direccion_entrega = @Direccion_Entrega, codigo_moneda = @Codigo_Moneda, tipo_cambio = @Tipo_Cambio, " &
                 "codigo_forpag = @Codigo_ForPag, porcentaje_impuesto = @Porc_Impuesto, importe_subtotal = @Importe_SubTotal, importe_impuesto = @Importe_IGV, " &
                 "importe_descuento = @Importe_Descuento, importe_inafecto = @Importe_Inafecto, importe_total = @Importe_Total, idvendedor = @IdVendedor, glosa = @Glosa, " &
-                "comentario = @Comentario, documento_ref = @Documento_Referencia, iddistribucion = @IdDistribucion, idauditoria = @IdAuditoria WHERE idtransaccion = @IdTransaccion", Datos.DeBE(BE))
+                "comentario = @Comentario, documento_ref = @Documento_Referencia, iddistribucion = @IdDistribucion, importe_percepcion = @importe_percepcion, idauditoria = @IdAuditoria " &
+                "WHERE idtransaccion = @IdTransaccion", Datos.DeBE(BE))
             Servir(l, BE.IdTransaccion, -1)
             l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)
             If BEMovimientos IsNot Nothing Then l.Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)

@@ -59,20 +59,22 @@ Public Class ValeAutomatico_BL
                            "@d", DocumentoVenta_BL.Fecha(Desde), "@e", If(IsDBNull(Codigo_Estado), Nothing, Codigo_Estado))
     End Function
 
-    ''' <summary>Every brand, with ok set for those of the rule (0: none).</summary>
+    ''' <summary>The rule's own brands (0: none; the screen adds rows to this table).</summary>
     Public Function traerMarcasPorID(ByVal IdValeAuto As Object) As DataTable
-        Return Datos.Tabla("SELECT m.codigo_marca, m.marca, m.marca AS descripcion, (x.idvaleauto IS NOT NULL) AS ok FROM marca m LEFT JOIN vale_automatico_marca x " &
-                           "ON x.codigo_marca = m.codigo_marca AND x.idvaleauto = @id WHERE m.codigo_estado = '01' ORDER BY m.marca", "@id", CInt(Val(If(IdValeAuto, 0))))
+        Return Datos.Tabla("SELECT x.codigo_marca, m.marca, m.marca AS descripcion FROM vale_automatico_marca x LEFT JOIN marca m ON m.codigo_marca = x.codigo_marca " &
+                           "WHERE x.idvaleauto = @id ORDER BY m.marca", "@id", CInt(Val(If(IdValeAuto, 0))))
     End Function
 
+    ''' <summary>The rule's own categories (idcategoria), which the screen ticks in its list of all.</summary>
     Public Function traerCategoriasPorID(ByVal IdValeAuto As Object) As DataTable
-        Return Datos.Tabla("SELECT c.idcategoria, c.categoria, (x.idvaleauto IS NOT NULL) AS ok FROM familia_categoria c LEFT JOIN vale_automatico_categoria x " &
-                           "ON x.idcategoria = c.idcategoria AND x.idvaleauto = @id WHERE c.codigo_estado = '01' ORDER BY c.categoria", "@id", CInt(Val(If(IdValeAuto, 0))))
+        Return Datos.Tabla("SELECT x.idcategoria, c.categoria FROM vale_automatico_categoria x LEFT JOIN familia_categoria c ON c.idcategoria = x.idcategoria " &
+                           "WHERE x.idvaleauto = @id ORDER BY c.categoria", "@id", CInt(Val(If(IdValeAuto, 0))))
     End Function
 
+    ''' <summary>The rule's own seasons (idtemporada), which the screen ticks in its list of all.</summary>
     Public Function traerTemporadasPorID(ByVal IdValeAuto As Object) As DataTable
-        Return Datos.Tabla("SELECT t.codigotemporada AS iditem, t.temporada AS item, (x.idvaleauto IS NOT NULL) AS ok FROM temporada t LEFT JOIN vale_automatico_temporada x " &
-                           "ON x.idtemporada = t.codigotemporada AND x.idvaleauto = @id ORDER BY t.temporada", "@id", CInt(Val(If(IdValeAuto, 0))))
+        Return Datos.Tabla("SELECT x.idtemporada, t.temporada FROM vale_automatico_temporada x LEFT JOIN temporada t ON t.codigotemporada = x.idtemporada " &
+                           "WHERE x.idvaleauto = @id ORDER BY t.temporada", "@id", CInt(Val(If(IdValeAuto, 0))))
     End Function
 
     ''' <summary>The active rules in force today for the branch (a rule without branches applies to all).</summary>

@@ -11,8 +11,9 @@ Public Class ValesConsumo_BL
     ''' <summary>Issues the voucher(s) of BE (cantidad_vales, at least one); True when issued.</summary>
     Public Shared Function nuevo(ByVal BE As ValesConsumo_BE) As Boolean
         Using l As New Datos.Lote()
+            Dim numero = BE.numero_vale
             For i = 1 To Math.Max(1, BE.cantidad_vales)
-                Emitir(l, BE)
+                Emitir(l, BE, If(i = 1, numero, Nothing))
             Next
             l.Confirmar()
         End Using
@@ -67,15 +68,15 @@ Public Class ValesConsumo_BL
         Return traerPorIDTransaccion(Idtransaccion)
     End Function
 
-    ''' <summary>Issues one voucher of BE, numbered by branch and id (sets BE.idvale and BE.numero_vale).</summary>
-    Friend Shared Sub Emitir(l As Datos.Lote, BE As ValesConsumo_BE)
+    ''' <summary>Issues one voucher of BE with the number typed (Numero), else numbered by branch and id (sets BE.idvale and BE.numero_vale).</summary>
+    Friend Shared Sub Emitir(l As Datos.Lote, BE As ValesConsumo_BE, Optional Numero As String = Nothing)
         BE.idauditoria = l.Auditar(0, "CREACION")
         BE.idvale = l.Insertar("INSERT INTO vales_consumo (idpersona, acreedor, importe, idmotivo, codigo_moneda, codigo_estado, flag_aplicado, fecha_emision, fecha_caducidad, " &
                                "idtransaccion, flag_automatico, idpromocion_cruzada, porc_vale, idsucursal, idauditoria) VALUES (@idpersona, @acreedor, @importe, @idmotivo, " &
                                "COALESCE(@codigo_moneda, '01'), COALESCE(@codigo_estado, '01'), 'N', COALESCE(@fecha_emision, CURRENT_TIMESTAMP), @fecha_caducidad, @idtransaccion, " &
                                "COALESCE(@flag_automatico, 'N'), @idpromocion_cruzada, @porc_vale, @suc, @idauditoria)", Datos.DeBE(BE, "@suc", Datos.IdSucursal()))
         BE.numero_vale = CStr(l.Escalar("UPDATE vales_consumo SET numero_vale = @n WHERE idvale = @id RETURNING numero_vale",
-                                        "@n", Format(Datos.IdSucursal(), "000") & Format(BE.idvale, "0000000"), "@id", BE.idvale))
+                                        "@n", If(String.IsNullOrEmpty(Numero), Format(Datos.IdSucursal(), "000") & Format(BE.idvale, "0000000"), Numero), "@id", BE.idvale))
     End Sub
 
     ''' <summary>Redeems the voucher on the sale; fails when it is not valid (voided, redeemed, expired).</summary>
