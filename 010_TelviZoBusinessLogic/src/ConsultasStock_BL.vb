@@ -166,13 +166,25 @@ Public Class ConsultasStock_BL
                            "LEFT JOIN producto p ON p.codigo_producto = x.codigo_producto WHERE x.idcruce = @id ORDER BY x.codigo_producto", "@id", Kardex_BL.Id(IdCruce))
     End Function
 
-    ''' <summary>Current stock of the warehouse with each product's price in the price list (lista_precio_detalle of the products area).</summary>
+    ''' <summary>Current stock of the warehouse with each product's price in the price list (lista_precio_detalle of the products area): the list,
+    ''' price type, price, discount and offer of the product's own code, else of its parent product (lists are priced on the parent).</summary>
     Public Shared Function stockConListaPrecios(ByVal IdAlmacen As Object, ByVal IdLista As Object) As DataTable
         Dim dt = Saldos(IdAlmacen, Nothing, Nothing, Nothing, Nothing, Nothing, Today, "N", True)
-        dt.Columns.Add("precio", GetType(Decimal))
+        For Each c In {"lista", "tipo_precio"}
+            If Not dt.Columns.Contains(c) Then dt.Columns.Add(c, GetType(String))
+        Next
+        For Each c In {"precio", "porc_descuento", "precio_oferta"}
+            If Not dt.Columns.Contains(c) Then dt.Columns.Add(c, GetType(Decimal))
+        Next
         For Each r As DataRow In dt.Rows
-            r("precio") = CDec(Val(If(Datos.Escalar("SELECT precio FROM lista_precio_detalle WHERE idlista = @l AND codigo_producto = @p", "@l", Kardex_BL.Id(IdLista),
-                                                   "@p", r("codigo_producto").ToString()), 0)))
+            Dim p = Datos.Tabla("SELECT l.lista, t.descripcion AS tipo_precio, d.precio, d.porc_descuento, d.precio_oferta FROM lista_precio_detalle d " &
+                                "JOIN lista_precio l ON l.idlista = d.idlista LEFT JOIN tipo_precio t ON t.idprecio = d.idprecio JOIN producto x ON x.codigo_producto = CAST(@p AS varchar(50)) " &
+                                "WHERE d.idlista = @l AND d.codigo_producto IN (x.codigo_producto, x.codigo_padre) " &
+                                "ORDER BY CASE WHEN d.codigo_producto = x.codigo_producto THEN 0 ELSE 1 END, d.idprecio LIMIT 1", "@l", Kardex_BL.Id(IdLista), "@p", r("codigo_producto").ToString())
+            If p.Rows.Count = 0 Then r("precio") = 0D : Continue For
+            For Each c As DataColumn In p.Columns
+                r(c.ColumnName) = p.Rows(0)(c)
+            Next
         Next
         Return dt
     End Function

@@ -116,9 +116,20 @@ Public Class ConsultasVentasCaja_BL
                            " GROUP BY l.codigo_producto, p.producto") & " ORDER BY p.producto", Horas(Codigo_Marca, Desde, Hasta, HoraIni, HoraFin))
     End Function
 
-    ''' <summary>Each salesperson's (0: all) sales between the dates: tickets, units, amounts and averages.</summary>
+    ''' <summary>Each line sold by the salesperson (0: all) between the dates, under the names of the Ventas por Vendedor pivot: the seller
+    ''' (dni, vendedor), the document, customer and product, and the seller's tickets (trx), ticket average (tprom) and units a ticket (uticket).</summary>
     Public Shared Function VentasVendedor(ByVal Desde As Object, ByVal Hasta As Object, ByVal IdVendedor As Object) As DataTable
-        Return PorVendedor(Desde, Hasta, " AND (@v = 0 OR c.idvendedor = @v)", "@v", CInt(Val(If(IdVendedor, 0))))
+        Return Datos.Tabla("SELECT vd.documento_identidad AS dni, COALESCE(vd.vendedor, 'SIN ASESOR') AS vendedor, CAST(c.fecha_documento AS date) AS fecha_documento, " &
+            "l.cantidad, l.importe_total AS imp, d.documento AS tipo_documento, c.documento, COALESCE(pe.persona, c.nombre) AS cliente, f.categoria, h.linea, l.codigo_producto, " &
+            "COALESCE(p.producto, l.producto) AS producto, p.codigo_unimed, g.marca AS ""Marcasucursal"", s.sucursal, t.trx, t.total / NULLIF(t.trx, 0) AS tprom, " &
+            "t.unidades / NULLIF(t.trx, 0) AS uticket, 0 AS ""Potenciales"", 0 AS ""Visitantes"" FROM detalle_documento l INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion " &
+            "LEFT JOIN vendedor vd ON vd.codigo_vendedor = c.idvendedor LEFT JOIN documento d ON d.codigo_documento = c.codigo_documento LEFT JOIN persona pe ON pe.idpersona = c.idpersona " &
+            "LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto LEFT JOIN familia_categoria f ON f.idcategoria = p.codigo_categoria " &
+            "LEFT JOIN familia_linea h ON h.idcategoria = p.codigo_categoria AND h.idlinea = p.codigo_linea LEFT JOIN marca g ON g.codigo_marca = p.codigo_marca " &
+            "LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal LEFT JOIN (SELECT c.idvendedor, COUNT(*) AS trx, SUM(c.importe_total) AS total, " &
+            "SUM((SELECT SUM(x.cantidad) FROM detalle_documento x WHERE x.idtransaccion = c.idtransaccion)) AS unidades FROM cabecera_documento c WHERE" & Valido &
+            " GROUP BY c.idvendedor) t ON t.idvendedor = c.idvendedor WHERE" & Valido & " AND (@v = 0 OR c.idvendedor = @v) ORDER BY c.fecha_documento, c.idtransaccion, l.secuencia",
+            "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@v", CInt(Val(If(IdVendedor, 0))))
     End Function
 
     ''' <summary>The same figures for every branch (the head office's view).</summary>

@@ -6,9 +6,9 @@ Public Class FormaPagoBL
         Return Datos.Tabla("SELECT codigo_forpag, forma_pago, nro_dias, flag_pos, CASE WHEN nro_dias > 0 THEN 'S' ELSE 'N' END AS flag_credito, codigo_estado, idauditoria FROM forma_pago WHERE codigo_estado = '01' ORDER BY codigo_forpag")
     End Function
 
-    ''' <summary>The terms offered at the point of sale.</summary>
+    ''' <summary>The payment forms of the point of sale (forma_pago_venta: codigo_forma_pagoventa, forma_pagoventa), which the card report filters by.</summary>
     Public Shared Function listarTodosPOS() As DataTable
-        Return Datos.Tabla("SELECT codigo_forpag, forma_pago, nro_dias, flag_pos, codigo_estado, idauditoria FROM forma_pago WHERE codigo_estado = '01' AND flag_pos = 'S' ORDER BY codigo_forpag")
+        Return Datos.Tabla("SELECT codigo_forma_pagoventa, forma_pagoventa, abreviado, codigo_estado, idauditoria FROM forma_pago_venta WHERE codigo_estado = '01' ORDER BY codigo_forma_pagoventa")
     End Function
 
     ''' <summary>Saves the term (codigo_forpag given, or the next one).</summary>

@@ -8,7 +8,7 @@ Public Class Pedidos_BL
         "v.vendedor, z.zona, a.idlocal, l.agencia AS local, a.importe_neto, a.importe_descuento, a.importe_impuesto, a.importe_total, a.descuento_importe, a.importe_flete, " &
         "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total END AS importe_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE 0 END AS importe_dolares, " &
         "a.porcentaje_impuesto AS igv, a.comentario, a.direccion_entrega, a.orden_cliente, a.codigo_estado, e.estado, a.flag_aprobado, a.fecha_aprobacion, a.usuario_aprobador, " &
-        "a.idecommerce AS IDECOMMERCE, a.idorder AS IDORDER, a.idpedido_tipo AS IDPEDIDO_TIPO, t.descripcion AS tipo, 0 AS IDINTERFACE_PEDIDO, a.idusuario, " &
+        "a.idecommerce AS IDECOMMERCE, a.idorder AS IDORDER, a.idpedido_tipo AS IDPEDIDO_TIPO, t.descripcion AS tipo, a.idinterface_pedido AS IDINTERFACE_PEDIDO, a.idusuario, " &
         "a.idusuario AS usuario_creacion, a.obs_rechazado, a.idauditoria, (SELECT SUM(x.cantidad) FROM pedido_detalle x WHERE x.idpedido = a.idpedido) AS cantidad " &
         "FROM pedido a LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN almacen al ON al.idalmacen = a.idalmacen " &
         "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN forma_pago f ON f.codigo_forpag = a.codigo_forpag " &
@@ -37,12 +37,12 @@ Public Class Pedidos_BL
                 "idvendedor, codigo_comprador, idsucursal, idlista, porcentaje_impuesto, importe_neto, importe_descuento, importe_impuesto, importe_total, importe_inafecto, " &
                 "descuento_importe, importe_flete, porc_descuento, tipo_cambio, codigo_documento_generar, comentario, flag_aprobado, flag_precio_imponible, orden_cliente, idlocal, " &
                 "fecha_vencimiento, contacto_nombre, contacto_email, nom_contacto, email_contacto, dni_contacto, nro_telefono, direccion_entrega, ubigeo_torbetor, idagencia, " &
-                "idpedido_tipo, idtipo_transferencia, idecommerce, idorder, metodo_pago, payment_gateway, flag_cola, flag_canje_letras, idpersona_local, idusuario, codigo_estado, idauditoria) " &
+                "idpedido_tipo, idtipo_transferencia, idinterface_pedido, idecommerce, idorder, metodo_pago, payment_gateway, flag_cola, flag_canje_letras, idpersona_local, idusuario, codigo_estado, idauditoria) " &
                 "VALUES (@FECHA, @IDEMPRESA, @NUMERO_SERIE, @NUMERO_PEDIDO, @CODIGO_DOCUMENTO, @IDPERSONA, @CODIGO_MONEDA, @CODIGO_FORPAG, @IDALMACEN, @IDVENDEDOR, " &
                 "@CODIGO_COMPRADOR, @IDSUCURSAL, @IDLISTA, @PORCENTAJE_IMPUESTO, @IMPORTE_NETO, @IMPORTE_DESCUENTO, @IMPORTE_IMPUESTO, @IMPORTE_TOTAL, @IMPORTE_INAFECTO, " &
                 "@DESCUENTO_IMPORTE, @IMPORTE_FLETE, @PORC_DESCUENTO, @TIPO_CAMBIO, @CODIGO_DOCUMENTO_GENERAR, @COMENTARIO, COALESCE(@FLAG_APROBADO, 'N'), @FLAG_PRECIO_IMPONIBLE, " &
                 "@ORDEN_CLIENTE, @IDLOCAL, @FECHA_VENCIMIENTO, @CONTACTO_NOMBRE, @CONTACTO_EMAIL, @NOM_CONTACTO, @EMAIL_CONTACTO, @DNI_CONTACTO, @NRO_TELEFONO, @DIRECCION_ENTREGA, " &
-                "@UBIGEO_TORBETOR, @IDAGENCIA, @IDPEDIDO_TIPO, @IDTIPO_TRANSFERENCIA, @IDECOMMERCE, @IDORDER, @METODO_PAGO, @PAYMENT_GATEWAY, COALESCE(@FLAG_COLA, 'N'), " &
+                "@UBIGEO_TORBETOR, @IDAGENCIA, @IDPEDIDO_TIPO, @IDTIPO_TRANSFERENCIA, @IDINTERFACE_PEDIDO, @IDECOMMERCE, @IDORDER, @METODO_PAGO, @PAYMENT_GATEWAY, COALESCE(@FLAG_COLA, 'N'), " &
                 "COALESCE(@FLAG_CANJE_LETRAS, 'N'), @IDPERSONA_LOCAL, @usuario, @CODIGO_ESTADO, @IDAUDITORIA)", Datos.DeBE(BE, "@usuario", Datos.Usuario()))
             Grabar(l, BE)
             l.Confirmar()
@@ -59,7 +59,7 @@ Public Class Pedidos_BL
                 "idvendedor = @IDVENDEDOR, idlista = @IDLISTA, porcentaje_impuesto = @PORCENTAJE_IMPUESTO, importe_neto = @IMPORTE_NETO, importe_descuento = @IMPORTE_DESCUENTO, " &
                 "importe_impuesto = @IMPORTE_IMPUESTO, importe_total = @IMPORTE_TOTAL, importe_inafecto = @IMPORTE_INAFECTO, descuento_importe = @DESCUENTO_IMPORTE, " &
                 "importe_flete = @IMPORTE_FLETE, codigo_documento_generar = @CODIGO_DOCUMENTO_GENERAR, comentario = @COMENTARIO, orden_cliente = @ORDEN_CLIENTE, idlocal = @IDLOCAL, " &
-                "fecha_vencimiento = @FECHA_VENCIMIENTO, direccion_entrega = @DIRECCION_ENTREGA, idagencia = @IDAGENCIA, idpedido_tipo = @IDPEDIDO_TIPO, " &
+                "fecha_vencimiento = @FECHA_VENCIMIENTO, direccion_entrega = @DIRECCION_ENTREGA, idagencia = @IDAGENCIA, idpedido_tipo = @IDPEDIDO_TIPO, idinterface_pedido = @IDINTERFACE_PEDIDO, " &
                 "flag_canje_letras = COALESCE(@FLAG_CANJE_LETRAS, flag_canje_letras), idauditoria = @IDAUDITORIA WHERE idpedido = @IDPEDIDO", Datos.DeBE(BE))
             l.Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @id", "@id", BE.IDPEDIDO)
             l.Ejecutar("DELETE FROM pedido_movimiento WHERE idpedido = @id", "@id", BE.IDPEDIDO)
@@ -128,8 +128,9 @@ Public Class Pedidos_BL
             "WHERE a.idecommerce <> 0 AND CAST(a.fecha AS date) BETWEEN @ini AND @fin" & Datos.Filtro(Filtro) & " ORDER BY a.fecha DESC", "@ini", FechaInicio.Date, "@fin", FechaFin.Date)
     End Function
 
+    ''' <summary>The e-commerce channels (IDECOMMERCE, ECOMMERCE) that web orders come from; Filtro is given SQL over alias a.</summary>
     Public Function traerPedidosEcommerce(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(Cabecera & " AND a.idecommerce <> 0" & Datos.Filtro(Filtro) & " ORDER BY a.fecha DESC")
+        Return Datos.Tabla("SELECT a.idecommerce AS IDECOMMERCE, a.ecommerce AS ECOMMERCE FROM ecommerce a WHERE a.codigo_estado = '01'" & Datos.Filtro(Filtro) & " ORDER BY a.ecommerce")
     End Function
 
     Public Function PedidosECEnviadosTorbetor() As DataTable

@@ -68,11 +68,11 @@ Public Class Puntos_BL
                            " ORDER BY e.fecha")
     End Function
 
-    ''' <summary>Cards whose earned points expired with a balance left; Filtro is given SQL over the columns listed, as alias a.</summary>
+    ''' <summary>Cards with a balance of points and the next date their earned points expire (vence; the screen asks for those due within N days); Filtro is given SQL over the columns listed, as alias a.</summary>
     Public Function puntosVencidos(ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT * FROM (SELECT t.idtarjeta, t.nombre AS auxiliar, 'DNI' AS tipo_documento, t.dni, p.email1, s.sucursal AS punto_emision, " &
-                           "MAX(m.fecha_vencimiento) AS vence, SUM(m.puntos) AS punto_disponibles FROM puntos_movimiento m INNER JOIN puntos_tarjeta t ON t.idtarjeta = m.idtarjeta " &
-                           "LEFT JOIN persona p ON p.idpersona = t.idpersona LEFT JOIN m_sucursales s ON s.idsucursal = m.idsucursal WHERE m.fecha_vencimiento < @hoy " &
+                           "MIN(CASE WHEN m.fecha_vencimiento >= @hoy THEN m.fecha_vencimiento END) AS vence, SUM(m.puntos) AS punto_disponibles FROM puntos_movimiento m INNER JOIN puntos_tarjeta t ON t.idtarjeta = m.idtarjeta " &
+                           "LEFT JOIN persona p ON p.idpersona = t.idpersona LEFT JOIN m_sucursales s ON s.idsucursal = m.idsucursal " &
                            "GROUP BY t.idtarjeta, t.nombre, t.dni, p.email1, s.sucursal HAVING SUM(m.puntos) > 0) a WHERE 1 = 1" & Datos.Filtro(Filtro), "@hoy", Today)
     End Function
 

@@ -1,0 +1,17 @@
+-- Commercial rows the screens need (issue 51): the e-commerce channels web orders come from (RsCampaniaEdit lists them),
+-- the order's "TRF de" interface (PedidosEdit stores it), and the web branch (idtipo_sucursal 9) with its warehouse "on web",
+-- from which FacturarPedidos / FacturarPedidosLinio invoice the web orders.
+CREATE TABLE IF NOT EXISTS mb_demo.ecommerce (idecommerce int PRIMARY KEY, ecommerce varchar(100), codigo_estado varchar(2) DEFAULT '01');
+INSERT INTO mb_demo.ecommerce (idecommerce, ecommerce) VALUES (1, 'TIENDA VIRTUAL'), (2, 'LINIO') ON CONFLICT DO NOTHING;
+
+ALTER TABLE mb_demo.pedido ADD COLUMN IF NOT EXISTS idinterface_pedido int DEFAULT 0;
+
+INSERT INTO mb_demo.almacen (idalmacen, almacen, abreviado, codigo_almacen, idempresa, idsucursal, flag_ecommerce) VALUES
+    (91, 'ALMACEN ON WEB', 'WEB', '91', 1, 2, 'S') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.almacen_empresa (idalmacen, idempresa) SELECT 91, 1 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.almacen_empresa WHERE idalmacen = 91);
+INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT 91, m.idmovimiento FROM mb_demo.almacen_movimiento m
+    WHERE NOT EXISTS (SELECT 1 FROM mb_demo.almacen_movimiento_almacen x WHERE x.idalmacen = 91);
+INSERT INTO mb_demo.m_sucursales (idsucursal, sucursal, abreviado, nombre_tienda, direccion1, idempresa, idalmacen, idcanal, idlista, idprecio, centro_costo,
+    codigo_marca, idtipo_sucursal, tipo_sucursal, codigo_punto_emision, fecha_inicio, codigo_estado) VALUES
+    (2, 'TIENDA ON WEB', 'WEB', 'TIENDA ON WEB', 'AV. PRINCIPAL 123, LIMA', 1, 91, 3, 1, 1, '0102', 1, 9, 9, 2, '2020-01-01', '01') ON CONFLICT DO NOTHING;
+SELECT setval(pg_get_serial_sequence('mb_demo.m_sucursales', 'idsucursal'), GREATEST(2, (SELECT MAX(idsucursal) FROM mb_demo.m_sucursales)));
