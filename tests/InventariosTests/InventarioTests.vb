@@ -25,6 +25,15 @@ Public Class InventarioTests
     End Function
 
     <Fact>
+    Public Sub Stock_con_lista_de_precios_da_la_lista_y_el_precio_del_producto()
+        Dim p As String = Nothing, a = Almacen(p)
+        Parte(a, True, "1000100001", 3, Now)
+        Dim fila = ConsultasStock_BL.stockConListaPrecios(a, 1).Select("codigo_producto = '1000100001'").Single()
+        Assert.Equal("LISTA GENERAL", fila("lista"))
+        Assert.Equal(89.9D, CDec(fila("precio")))
+    End Sub
+
+    <Fact>
     Public Sub Ingreso_y_salida_quedan_en_el_stock_y_el_kardex()
         Dim p As String = Nothing, a = Almacen(p)
         Dim ingreso = Parte(a, True, p, 10, Now.AddMinutes(-1), 5)

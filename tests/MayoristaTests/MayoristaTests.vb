@@ -40,6 +40,16 @@ Public Class MayoristaTests
     End Sub
 
     <Fact>
+    Public Sub Comprobante_de_percepcion_se_guarda_con_su_importe_y_se_lista()
+        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "040", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 3, .Codigo_Moneda = "01",
+            .flag_percepcion = "S", .importe_percepcion = 2.36D}
+        Dim id = Documento_Transaccion_BL.Nuevo(BE)
+        Dim fila = Documento_Transaccion_BL.Listar_Todos_Cabecera(Today, Today, "c.flag_percepcion='S'").Select("idtransaccion = " & id).Single()
+        Assert.Equal("S", fila("flag_percepcion"))
+        Assert.Equal(2.36D, CDec(fila("importe_percepcion")))
+    End Sub
+
+    <Fact>
     Public Sub Pedido_se_registra_se_envia_a_aprobar_se_aprueba_y_se_anula()
         Dim BL As New Pedidos_BL, BE = Pedido()
         Dim filtro = "a.idpedido = " & BE.IDPEDIDO

@@ -41,6 +41,18 @@ Public Class DocumentoVentaTests
     End Sub
 
     <Fact>
+    Public Sub Venta_del_vendedor_aparece_con_los_campos_del_pivot()
+        Dim BE = Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118))
+        BE.Idvendedor = 1
+        Dim id = DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+        Dim doc = DocumentoVenta_BL.ObtenerCabecera(id, "").Documento
+        Dim fila = ConsultasVentasCaja_BL.VentasVendedor(Today, Today, 1).Select("documento = '" & doc & "'").Single()
+        Assert.Equal(118D, CDec(fila("imp")))
+        Assert.Equal(Venta.Producto, fila("codigo_producto"))
+        Assert.True(CInt(fila("trx")) >= 1)
+    End Sub
+
+    <Fact>
     Public Sub Nota_de_credito_se_resta_de_su_venta_en_el_analisis()
         Dim vendida = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), Nothing, Nothing)
         ' The credit note as VentaRapidaNuevaNCLocal writes it: its amounts negative, its quantity positive.

@@ -17,6 +17,8 @@ Public Class PuntosSeparacionesTests
         DocumentoVenta_BL.NuevoComercial(Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10)), Nothing, Nothing, Nothing, Nothing, Nothing, False, Nothing,
                                          New Puntos_Chic_BE With {.idtarjeta = idtarjeta, .porcentaje = "0.05", .puntos_consumidos = "2"})
         Assert.Equal(antes + 3D, saldo())
+        ' The points earned today fall due within the year: listed among those due between 300 and 400 days.
+        Assert.Single(BL.puntosVencidos("a.idtarjeta = " & idtarjeta & " AND datediff(dd, GETDATE(), a.vence) between 300 and 400").Rows)
         Assert.ThrowsAny(Of Exception)(Function() DocumentoVenta_BL.NuevoComercial(Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10)), Nothing, Nothing, Nothing, Nothing,
                                        Nothing, False, Nothing, New Puntos_Chic_BE With {.idtarjeta = idtarjeta, .puntos_consumidos = CStr(antes + 4)}))
         Assert.Equal(antes + 3D, saldo())

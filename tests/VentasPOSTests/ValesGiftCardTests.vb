@@ -8,9 +8,11 @@ Public Class ValesGiftCardTests
     <Fact>
     Public Sub Vale_emitido_se_canjea_una_sola_vez()
         Dim vale As New ValesConsumo_BE With {.idpersona = 3, .acreedor = "PEREZ GOMEZ JUAN", .importe = 20, .idmotivo = 1, .fecha_emision = Today,
-                                              .fecha_caducidad = Today.AddMonths(1), .flag_automatico = "N", .cantidad_vales = 1}
+                                              .fecha_caducidad = Today.AddMonths(1), .flag_automatico = "N", .cantidad_vales = 1, .numero_vale = "9" & (Now.Ticks Mod 1000000000)}
+        Dim tecleado = vale.numero_vale
         Assert.True(ValesConsumo_BL.nuevo(vale))
         Dim BL As New ValesConsumo_BL
+        Assert.Equal(tecleado, BL.traerPorID(vale.idvale).numero_vale)
         Dim leido = BL.traerPorNumero(vale.numero_vale, 3, "flag_aplicado='N' and flag_automatico='N'")
         Assert.Equal(20D, leido.importe)
         Dim pago = Venta.Pago("012", "01", 20)
@@ -19,6 +21,19 @@ Public Class ValesGiftCardTests
         Assert.Equal(id, BL.traerPorIDTransaccion(id).Rows(0)("idtransaccion_aplicacion"))
         Assert.Equal(0, BL.traerPorNumero(vale.numero_vale, 3, "flag_aplicado='N' and flag_automatico='N'").idvale)
         Assert.ThrowsAny(Of Exception)(Function() DocumentoVenta_BL.NuevoComercial(Venta.Nueva(20, Today, "0001", pago), Nothing, Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub Regla_de_vales_automaticos_trae_solo_sus_marcas_y_categorias()
+        Dim BL As New ValeAutomatico_BL
+        Dim BE As New ValeAutomatico_BE With {.descripcion = "REGLA PRUEBA", .abreviado = "RP", .fecha_inicio = Today, .fecha_fin = Today.AddDays(30), .importe_consumo = 100,
+            .importe_vale = 10, .idmotivo = 1, .codigo_estado = "01",
+            .marcas = New List(Of ValeAutomatico_BE.MarcasBE) From {New ValeAutomatico_BE.MarcasBE With {.codigo_marca = 1}},
+            .categorias = New List(Of ValeAutomatico_BE.CategoriasBE) From {New ValeAutomatico_BE.CategoriasBE With {.idcategoria = 1}}}
+        Assert.True(BL.nuevo(BE))
+        Assert.Equal({1}, BL.traerMarcasPorID(BE.idvaleauto).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("codigo_marca"))))
+        Assert.Equal({1}, BL.traerCategoriasPorID(BE.idvaleauto).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idcategoria"))))
+        Assert.Empty(BL.traerTemporadasPorID(BE.idvaleauto).Rows)
     End Sub
 
     <Fact>
