@@ -11,10 +11,10 @@ Partial Public Class DepositosGarantiasEdit
     Friend WithEvents deFechaInicio As DevExpress.XtraEditors.DateEdit
     Friend WithEvents cboClientes As UC_Buscador_Nuevo
 
-    Dim BE As DepositosGarantia_BE
+    Dim BE As New DepositosGarantia_BE
 
-    Dim BECaja As Movimiento_Cuenta_Banco_BE
-    Dim BEVou As Voucher_BE
+    Dim BECaja As New Movimiento_Cuenta_Banco_BE
+    Dim BEVou As New Voucher_BE
 
     Dim TBDet As DataTable
     Dim TBCajas As DataTable

@@ -182,10 +182,10 @@ Partial Public Class DepositosGarantiasEdit
     End Sub
 
     Private Sub cboClientes_Actualizado1(Valor As String) Handles cboClientes.Actualizado
-        ' An empty or non-numeric code gives Val 0, so neither field is filled. The address box
-        ' gets the description, and the identity number comes from the first row of Tabla.
+        ' An empty or non-numeric code gives Val 0, so neither field is filled. The address
+        ' and the identity number come from the first row of Tabla.
         If Val(cboClientes.Codigo) > 0 Then
-            txtDireccion.EditValue = cboClientes.Descripcion
+            txtDireccion.EditValue = cboClientes.Tabla.Rows(0).Item("direccion")
             txtRuc.EditValue = cboClientes.Tabla.Rows(0).Item("numero_identidad")
         End If
     End Sub

@@ -10,6 +10,11 @@ Public Class Comodato_BL
             If be.Idempresa = 0 Then be.Idempresa = Datos.IdEmpresa()
             If be.Numero_documento = 0 Then be.Numero_documento = CInt(l.Escalar("SELECT COALESCE(MAX(numero_documento), 0) + 1 FROM comodato WHERE codigo_documento = @d AND serie = @s",
                                                                               "@d", be.Codigo_documento, "@s", be.Serie))
+            ' The series' number advances (the screen proposes numero_actual + 1), past any number already given.
+            Dim n = l.Escalar("UPDATE documento_serie SET numero_actual = GREATEST(COALESCE(numero_actual, 0), @n - 1, " &
+                "(SELECT COALESCE(MAX(numero_documento), 0) FROM comodato WHERE codigo_documento = @d AND serie = @s)) + 1 WHERE codigo_documento = @d AND numero_serie = @s RETURNING numero_actual",
+                              "@d", be.Codigo_documento, "@s", be.Serie, "@n", be.Numero_documento)
+            If n IsNot Nothing Then be.Numero_documento = CInt(n)
             be.Idcomodato = l.Insertar("INSERT INTO comodato (codigo_documento, serie, numero_documento, idempresa, idpersona, idvendedor, iddistribucion, idtransaccion, referencia, " &
                 "direccion, fecha_emision, observacion, idauditoria) VALUES (@Codigo_documento, @Serie, @Numero_documento, @Idempresa, @Idpersona, @Idvendedor, @IdOrdenDistribucion, " &
                 "@Idtransaccion, @Referencia, @Direccion, COALESCE(@Fecha_emision, CURRENT_TIMESTAMP), @Observacion, @Idauditoria)", Datos.DeBE(be))

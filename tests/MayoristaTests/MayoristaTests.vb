@@ -94,6 +94,15 @@ Public Class MayoristaTests
         Assert.Equal(0, Comodato_BL.liquidacionComodato(od).Rows.Count)
     End Sub
 
+    ''' <summary>Loans saved one after another, each with the number ComodatoEdit proposes (the series' numero_actual + 1), take consecutive numbers.</summary>
+    <Fact>
+    Public Sub Comodatos_seguidos_toman_numeros_seguidos_de_la_serie()
+        Dim nuevo = Function() Comodato_BL.traerCabeceraPorID(Comodato_BL.nuevo(New Comodato_BE With {.Codigo_documento = "033", .Serie = 1, .Idpersona = 15, .Idvendedor = 1,
+            .Fecha_emision = Today, .Numero_documento = Documento_Serie_BL.traerSerie("033", 1, 0).NumeroActual + 1})).Numero_documento
+        Dim primero = nuevo()
+        Assert.Equal(primero + 1, nuevo())
+    End Sub
+
     <Fact>
     Public Sub Liquidacion_de_la_ruta_cobra_sus_ventas_y_la_cierra()
         Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 1})

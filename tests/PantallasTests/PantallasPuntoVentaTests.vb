@@ -69,6 +69,36 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>A new deposit in guarantee (DepositosGarantiasEdit > Guardar): the customer's address in Dirección, the deposit saved with its
+    ''' cash income at the register.</summary>
+    <Fact>
+    Public Sub Deposito_en_garantia_nuevo_se_graba()
+        Dim glosa = "DEPOSITO " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using pantalla As New DepositosGarantiasEdit
+            pantalla.Show()
+            Ctl(pantalla, "cboClientes").Codigo = "15"
+            Assert.Equal("AV. JAVIER PRADO 1234, SAN ISIDRO", CStr(Ctl(pantalla, "txtDireccion").EditValue))
+            Ctl(pantalla, "cboGarantia").Codigo = "2"
+            Ctl(pantalla, "txtImportePrestamo").EditValue = 150D
+            Ctl(pantalla, "txtGlosa").EditValue = glosa
+            Ctl(pantalla, "deFechaEmision").EditValue = Today
+            Dim cajas As DataTable = Ctl(pantalla, "cbCaja").Properties.DataSource
+            Ctl(pantalla, "cbCaja").EditValue = cajas.Select("descripcion = 'CAJA 1 TIENDA DEMO'")(0)("indice")
+            Ctl(pantalla, "txtNumeroOperacion").EditValue = "OP-42"
+            Ctl(pantalla, "cboVendedor").Codigo = "3"
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                           f.Aceptar(True)
+                                       Next
+                                   End Sub
+                t.Start()
+                Ctl(pantalla, "btnGuardar").PerformClick()
+            End Using
+        End Using
+        Assert.Equal(150D, CDec(Ejecutar("SELECT importe FROM deposito_garantia WHERE glosa = @g AND idpersona = 15", "@g", glosa)))
+    End Sub
+
     ''' <summary>The credit note of a sale (VentaRapidaNuevaNCLocal opened with the sale): the customer's panel, its lines and the four kinds
     ''' of note; Imprimir records the note against the sale.</summary>
     <Fact>
