@@ -367,6 +367,10 @@ Public Class PlanLista
         If gvPrincipal.GetFocusedRowCellValue("tipo_plan") IsNot Nothing Then
 
             If gvPrincipal.GetFocusedRowCellValue("tipo_plan").ToString = "1" Then
+                ' The new phase is the focused plan's, with no lines yet; Grabar opens it (CrearBA).
+                Frm.IdPlan = CInt(gvPrincipal.GetFocusedRowCellValue("idplan").ToString)
+                Frm.EsEdicion = "N"
+                Frm.TBDetalle = BL.TraerPlanBA(Frm.IdPlan, 0, 0).Clone()
                 Frm.Show()
             Else
                 Dim frm1 As New ImportarExcelBA

@@ -2,14 +2,16 @@
 ''' their summary, budget and follow-up against the purchase orders.</summary>
 Public Class Planeamiento_BL
 
-    Private Const Lineas As String = "SELECT a.*, a.descripcion AS descripcion_ba, a.fase AS idfase, c.canal, m.marca, p.persona AS ""Cliente"", e.estado, FALSE AS ok, " &
+    Private Const Lineas As String = "SELECT a.*, a.descripcion AS descripcion_ba, a.fase AS idfase, c.canal, m.marca, p.persona AS ""Cliente"", e.estado, t.temporada, fc.categoria, li.linea, FALSE AS ok, " &
         "a.costo_unit_local_plan * a.unidades AS costoplanificado, a.costo_unit_local_neg * a.unidades AS costonegociado FROM plan_ba a LEFT JOIN canal c ON c.idcanal = a.idcanal " &
-        "LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN persona p ON p.idpersona = a.idcliente LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE a.codigo_estado <> '05'"
+        "LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN persona p ON p.idpersona = a.idcliente LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
+        "LEFT JOIN temporada t ON t.codigotemporada = a.idtemporada LEFT JOIN familia_categoria fc ON fc.idcategoria = a.idcategoria " &
+        "LEFT JOIN familia_linea li ON li.idcategoria = a.idcategoria AND li.idlinea = a.idlinea WHERE a.codigo_estado <> '05'"
 
     ''' <summary>Plans of the brand (by its name; "" for all) that overlap the period, one row each, with the phase open in it
     ''' (idfase/fase: the highest phase in state 01; 1 before any).</summary>
     Public Function TraerPlan(ByVal Marca As String, ByVal FechaIni As Date, ByVal FechaFin As Date) As DataTable
-        Return Datos.Tabla("SELECT a.idplan, a.titulo, a.tipo_plan, a.codigo_marca, m.marca, a.idtemporada, a.codigo_solicitante, a.fecha_inicio, a.fecha_fin, a.codigo_estado, e.estado, " &
+        Return Datos.Tabla("SELECT a.idplan, a.titulo, a.tipo_plan, a.tipo_plan AS tipo, a.codigo_marca, m.marca, a.idtemporada, a.codigo_solicitante, a.fecha_inicio, a.fecha_fin, a.codigo_estado, e.estado, " &
             "COALESCE((SELECT MAX(f.fase) FROM plan_fase f WHERE f.idplan = a.idplan AND f.codigo_estado = '01'), 1) AS idfase, " &
             "COALESCE((SELECT MAX(f.fase) FROM plan_fase f WHERE f.idplan = a.idplan AND f.codigo_estado = '01'), 1) AS fase FROM plan a " &
             "LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
@@ -35,11 +37,28 @@ Public Class Planeamiento_BL
         Return Datos.Tabla("SELECT a.idplan, a.titulo, a.fecha_inicio, a.fecha_fin FROM plan a WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " ORDER BY a.idplan DESC")
     End Function
 
-    ''' <summary>Per phase: lines, parent styles, units and budget of the plan.</summary>
+    ''' <summary>The plan's phases (IdFase 0: all), one row each as PlanLista's phase grid binds it: the phases opened (plan_fase)
+    ''' or with lines, labelled as LLenarFase does; the plan's title as collection; lines, parent styles, units; costs planned,
+    ''' adjusted (the negotiated unit cost where there is one), negotiated and real with the units received (the entries of the
+    ''' styles' products, as TraerSeguimientoBA counts them); the latest purchase order of those products; the phase's state.</summary>
     Public Function TraerPlanBAResumen(ByVal IdPlan As Object, ByVal IdFase As Object) As DataTable
-        Return Datos.Tabla("SELECT a.idplan, a.fase, a.fase AS idfase, COUNT(*) AS nro_modelos, COUNT(DISTINCT a.codigo_padre) AS nro_padres, SUM(a.unidades) AS unidades, " &
-            "SUM(a.costo_unit_local_plan * a.unidades) AS costoplanificado, SUM(a.vta_retail) AS vta_retail FROM plan_ba a WHERE a.codigo_estado <> '05' AND a.idplan = @p " &
-            "AND (@f = 0 OR a.fase = @f) GROUP BY a.idplan, a.fase ORDER BY a.fase", "@p", CInt(Val(If(IdPlan, 0))), "@f", CInt(Val(If(IdFase, 0))))
+        Return Datos.Tabla("SELECT s.*, o.numero_orden, CASE WHEN s.idorden > 0 THEN 'S' ELSE 'N' END AS flag_orden_compra FROM (SELECT p.idplan, f.fase, f.fase AS idfase, " &
+            "CASE WHEN f.fase = 4 THEN 'FASE FINAL' ELSE 'FASE ' || CAST(f.fase AS varchar(2)) END AS descripcion_ba, p.titulo AS coleccion, COUNT(a.idplan_ba) AS nro_modelos, " &
+            "COUNT(DISTINCT a.codigo_padre) AS nro_padres, COUNT(DISTINCT a.codigo_padre) AS nrocodigo_padre, COALESCE(SUM(a.unidades), 0) AS unidades, " &
+            "COALESCE(SUM(a.unidades), 0) AS cantsolicitada, COALESCE(SUM(a.costo_unit_local_plan * a.unidades), 0) AS costoplanificado, " &
+            "COALESCE(SUM(COALESCE(NULLIF(a.costo_unit_local_neg, 0), a.costo_unit_local_plan) * a.unidades), 0) AS costoajustado, " &
+            "COALESCE(SUM(a.costo_unit_local_neg * a.unidades), 0) AS costonegociado, COALESCE(SUM(a.costo_real), 0) AS costoreal, COALESCE(SUM(a.recibido), 0) AS unidadereales, " &
+            "COALESCE(SUM(a.recibido), 0) AS cantatendida, COALESCE(SUM(a.vta_retail), 0) AS vta_retail, COALESCE(MAX(a.idorden), 0) AS idorden, " &
+            "COALESCE(MAX(pf.codigo_estado), '01') AS codigo_estado, MAX(e.estado) AS estado, 0 AS idauditoria " &
+            "FROM plan p JOIN (SELECT fase FROM plan_fase WHERE idplan = @p UNION SELECT fase FROM plan_ba WHERE idplan = @p AND codigo_estado <> '05') f ON 1 = 1 " &
+            "LEFT JOIN (SELECT b.*, (SELECT SUM(d.cantidad) FROM detalle_kardex d JOIN kardex k ON k.idkardex = d.idkardex JOIN producto x ON x.codigo_producto = d.codigo_producto " &
+            "WHERE x.codigo_padre = b.codigo_padre AND k.tipo_movimiento = 'I' AND k.codigo_estado <> '05') AS recibido, (SELECT SUM(d.costo_movimiento) FROM detalle_kardex d " &
+            "JOIN kardex k ON k.idkardex = d.idkardex JOIN producto x ON x.codigo_producto = d.codigo_producto WHERE x.codigo_padre = b.codigo_padre AND k.tipo_movimiento = 'I' " &
+            "AND k.codigo_estado <> '05') AS costo_real, (SELECT MAX(c.idorden) FROM compras_orden_detalle c JOIN producto x ON x.codigo_producto = c.codigo_producto " &
+            "WHERE x.codigo_padre = b.codigo_padre) AS idorden FROM plan_ba b WHERE b.codigo_estado <> '05') a ON a.idplan = p.idplan AND a.fase = f.fase " &
+            "LEFT JOIN plan_fase pf ON pf.idplan = p.idplan AND pf.fase = f.fase LEFT JOIN estado e ON e.codigo_estado = pf.codigo_estado " &
+            "WHERE p.idplan = @p AND (@f = 0 OR f.fase = @f) GROUP BY p.idplan, f.fase, p.titulo) s LEFT JOIN compras_orden_cabecera o ON o.idorden = s.idorden ORDER BY s.fase",
+            "@p", CInt(Val(If(IdPlan, 0))), "@f", CInt(Val(If(IdFase, 0))))
     End Function
 
     Public Function TraerNroPadresFase(ByVal Filtro As String) As DataTable
@@ -63,8 +82,16 @@ Public Class Planeamiento_BL
             "SUM(a.vta_retail) AS vta_retail FROM plan_ba a WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " GROUP BY a.fase ORDER BY a.fase")
     End Function
 
-    ''' <summary>Adds every line of the table to the plan (the columns that plan_ba has).</summary>
+    ''' <summary>Adds every line of the table to the plan (the columns that plan_ba has). No lines (the new phase of a plan built
+    ''' by hand, PlanLista's Nueva Fase): the plan's next phase (or the one given) is opened, with no lines yet.</summary>
     Public Function CrearBA(ByVal TBDetalle As DataTable, ByVal IdPlan As Object, ByVal Fase As Object) As Boolean
+        If TBDetalle Is Nothing OrElse TBDetalle.Rows.Count = 0 Then
+            Dim siguiente = CInt(Val(If(Fase, 0)))
+            If siguiente = 0 Then siguiente = CInt(Datos.Escalar("SELECT COALESCE(MAX(fase), 0) + 1 FROM (SELECT fase FROM plan_fase WHERE idplan = @p UNION " &
+                                                                 "SELECT fase FROM plan_ba WHERE idplan = @p AND codigo_estado <> '05') f", "@p", CInt(Val(If(IdPlan, 0)))))
+            If CInt(Val(If(IdPlan, 0))) > 0 AndAlso siguiente <= 4 Then CambiarEstadoFase("01", CStr(IdPlan), CStr(siguiente), Nothing)
+            Return True
+        End If
         Using l As New Datos.Lote()
             For Each r As DataRow In TBDetalle.Rows
                 If r.RowState = DataRowState.Deleted Then Continue For

@@ -44,4 +44,21 @@ Public Class PlaneamientoTests
         Assert.Equal(1, CInt(Assert.Single(BL.TraerPlan("", Today, Today).Select("idplan = " & plan))("idfase")))
     End Sub
 
+    ''' <summary>Nueva Fase on a plan of type 1 (no lines yet, as PlanLista hands it on) opens the plan's phase, which the phase
+    ''' grid lists with the columns it binds (Editar Fase reads descripcion_ba); its lines carry what Planeamiento_BA's origenBA reads.</summary>
+    <Fact>
+    Public Sub Nueva_fase_de_plan_tipo_1_se_lista_para_editar()
+        Dim BL As New Planeamiento_BL
+        Dim plan = BL.NuevoPlan(New Planeamiento_BE With {.TITULO = "PLAN " & Now.Ticks, .CODIGO_MARCA = 1, .FECHA_INICIO = Today, .FECHA_FIN = Today.AddMonths(3), .TIPO_PLAN = "1"})
+        Assert.True(BL.CrearBA(BL.TraerPlanBA(plan, 0, 0).Clone(), plan, 0))
+        Dim fase = Assert.Single(BL.TraerPlanBAResumen(plan, 1).Rows.Cast(Of DataRow))
+        Assert.Equal("FASE 1", fase("descripcion_ba"))
+        For Each c In {"coleccion", "nrocodigo_padre", "costoajustado", "costoreal", "unidadereales", "numero_orden", "flag_orden_compra"}
+            Assert.True(fase.Table.Columns.Contains(c), c)
+        Next
+        For Each c In {"temporada", "categoria", "linea"}
+            Assert.True(BL.TraerPlanBA(plan, 1, 0).Columns.Contains(c), c)
+        Next
+    End Sub
+
 End Class
