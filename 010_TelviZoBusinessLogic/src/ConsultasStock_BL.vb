@@ -28,7 +28,7 @@ Public Class ConsultasStock_BL
                 Case Else : s &= " AND (d.codigo_producto LIKE '%' || @f || '%' OR p.producto LIKE '%' || @f || '%')"
             End Select
         End If
-        If Texto(Codigo_Categoria) <> "" Then s &= " AND CAST(p.codigo_categoria AS varchar(20)) = ANY(string_to_array(@cat, ','))"
+        If Texto(Codigo_Categoria) <> "" AndAlso Texto(Codigo_Categoria) <> "0" Then s &= " AND CAST(p.codigo_categoria AS varchar(20)) = ANY(string_to_array(@cat, ','))"
         If Texto(Codigo_Linea) <> "" Then s &= " AND CAST(p.codigo_linea AS varchar(20)) = ANY(string_to_array(@lin, ','))"
         If Texto(Codigo_Marca) <> "" Then s &= " AND CAST(p.codigo_marca AS varchar(20)) = ANY(string_to_array(@mar, ','))"
         Return s

@@ -147,4 +147,53 @@ Public Class PantallasDevExpressTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnDocumentoSeGrabaAlHaberElegidoEnSuGrupo()
+        Dim nombre = "DOC DX " & (Now.Ticks Mod 1000000000)
+        Try
+            Using pantalla As New Man_Documento_Edit
+                pantalla.Id_Registro = ""
+                pantalla.Show()
+                Application.DoEvents()
+                Ctl(pantalla, "txtDesc").EditValue = nombre
+                Ctl(pantalla, "txtAbrev").EditValue = "DXH"
+                Dim grupo As Control = Ctl(pantalla, "rgDH")
+                Dim caja = grupo.Controls(0)
+                Dim haber = caja.Controls.OfType(Of RadioButton)().Single(Function(r) r.Text = "Haber")
+                Assert.True(caja.ClientRectangle.Contains(haber.Bounds.Location) AndAlso haber.Right <= caja.ClientSize.Width)   ' in sight, so it can be clicked
+                haber.PerformClick()
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Assert.Equal("H", Ejecutar("SELECT dh FROM documento WHERE documento = @d", "@d", nombre))
+        Finally
+            Ejecutar("DELETE FROM documento WHERE documento = @d", "@d", nombre)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OrdenesDeProduccionMuestraSuListaDeOrdenes()
+        Using pantalla As New ProductosProceso
+            pantalla.Show()
+            Application.DoEvents()
+            ' the designer collapses its split without naming a panel to collapse: both stay
+            Assert.True(DirectCast(Ctl(pantalla, "gcPrincipal"), Control).Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StockALaFechaListaSinLineaElegida()
+        Using pantalla As New StockFecha
+            pantalla.Show()
+            Application.DoEvents()
+            DirectCast(Ctl(pantalla, "cbAlmacen"), DevExpress.XtraEditors.CheckedComboBoxEdit).SetEditValue("1")
+            pantalla.CargarDatos()   ' no line or brand ticked
+            Dim trabajo = DirectCast(Ctl(pantalla, "BackgroundWorker1"), System.ComponentModel.BackgroundWorker), limite = Now.AddSeconds(60)
+            Do While trabajo.IsBusy AndAlso Now < limite
+                Application.DoEvents()
+            Loop
+            Application.DoEvents()
+            Assert.IsType(Of DataTable)(DirectCast(Ctl(pantalla, "GridControl1"), DevExpress.XtraGrid.GridControl).DataSource)
+        End Using
+    End Sub
+
 End Class

@@ -248,6 +248,8 @@ namespace DevExpress.XtraEditors
                 c.Items.Clear();
                 foreach (var r in rows) c.Items.Add(Convert.ToString(RepositoryItemLookUpEditBase.GetField(r, Properties.DisplayMember)) ?? "");
                 c.EndUpdate();
+                // the list is as wide as its longest text, though the editor is narrower (a grid's cell)
+                c.DropDownWidth = Math.Max(c.Width, c.Items.Cast<string>().Select(t => TextRenderer.MeasureText(t, c.Font).Width).DefaultIfEmpty(0).Max() + SystemInformation.VerticalScrollBarWidth + 8);
                 int idx = IndexOfValue(EditValue);
                 c.SelectedIndex = idx;
             }
@@ -462,12 +464,13 @@ namespace DevExpress.XtraEditors
 
         public SpinEdit() { base.EditValue = 0m; }
 
-        protected override bool ShowsButton(EditorButton b) =>
+        /// <summary>The first button is the spin button (whatever its kind), drawn by the inner up/down box.</summary>
+        protected override bool ShowsButton(EditorButton b) => b.Index > 0 &&
             !(b.Kind == ButtonPredefines.Combo || b.Kind == ButtonPredefines.Up || b.Kind == ButtonPredefines.Down || b.Kind == ButtonPredefines.DropDown);
 
         protected override Control CreateInnerControl()
         {
-            var n = new NumericUpDown { Minimum = -1000000000000m, Maximum = 1000000000000m, DecimalPlaces = 0, TextAlign = HorizontalAlignment.Right };
+            var n = new SpinBox { Minimum = -1000000000000m, Maximum = 1000000000000m, DecimalPlaces = 0, TextAlign = HorizontalAlignment.Right };
             n.ValueChanged += (s, e) => { if (!Updating) Push(n.Value); };
             n.TextChanged += (s, e) =>
             {
@@ -481,6 +484,16 @@ namespace DevExpress.XtraEditors
         {
             Syncing = true;
             try { ChangeEditValue(d); } finally { Syncing = false; }
+        }
+
+        /// <summary>Mono lays the text box under the up/down buttons, hiding right-aligned digits: it ends where they begin.</summary>
+        class SpinBox : NumericUpDown
+        {
+            protected override void OnLayout(LayoutEventArgs e)
+            {
+                base.OnLayout(e);
+                if (Controls.Count == 2 && Controls[0].Left > 0 && Controls[1].Right > Controls[0].Left) Controls[1].Width = Controls[0].Left - Controls[1].Left;
+            }
         }
 
         protected override void ApplyProperties()
@@ -501,6 +514,7 @@ namespace DevExpress.XtraEditors
                 n.DecimalPlaces = dp >= 0 ? Math.Min(dp, 10) : 2;
                 n.ThousandsSeparator = (p.Mask.EditMask ?? "").StartsWith("n", StringComparison.OrdinalIgnoreCase);
                 n.ReadOnly = p.ReadOnly;
+                if (p.Appearance.Options.UseTextOptions) n.TextAlign = p.Appearance.TextOptions.ToHorizontalAlignment();
                 n.InterceptArrowKeys = !p.ReadOnly;
             }
             finally { Updating = false; }
@@ -670,6 +684,7 @@ namespace DevExpress.XtraEditors
             list.Dock = DockStyle.Fill;
             panel.Controls.Add(list);
             panel.Visible = false;
+            base.EditValue = ""; // the text of its ticked items: none
         }
 
         protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemCheckedComboBoxEdit();
@@ -683,7 +698,8 @@ namespace DevExpress.XtraEditors
                 SetEditValue(EditValue);
                 list.Items.Clear();
                 foreach (var i in Properties.Items) list.Items.Add(i, i.CheckState == CheckState.Checked);
-                panel.Size = new Size(Math.Max(Width, 150), Math.Min(300, 8 + list.ItemHeight * Math.Max(1, Properties.Items.Count) + 4));
+                int widest = Properties.Items.Select(i => TextRenderer.MeasureText(i.ToString(), list.Font).Width).DefaultIfEmpty(0).Max() + 24 + SystemInformation.VerticalScrollBarWidth;
+                panel.Size = new Size(Math.Max(Width, Math.Max(150, widest)), Math.Min(300, 8 + list.ItemHeight * Math.Max(1, Properties.Items.Count) + 4));
                 return panel;
             }
         }

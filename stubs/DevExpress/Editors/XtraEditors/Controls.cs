@@ -235,7 +235,21 @@ namespace DevExpress.XtraEditors
             get => visibility;
             set { visibility = value; Panel2Collapsed = value == SplitPanelVisibility.Panel1; Panel1Collapsed = value == SplitPanelVisibility.Panel2; }
         }
-        public bool Collapsed { get => Panel1Collapsed || Panel2Collapsed; set { if (fixedPanel == SplitFixedPanel.Panel2) Panel2Collapsed = value; else Panel1Collapsed = value; } }
+        /// <summary>Collapsed collapses only the panel named here (none by default).</summary>
+        public SplitCollapsePanel CollapsePanel { get => collapsePanel; set { collapsePanel = value; Collapsed = collapsed; } }
+        SplitCollapsePanel collapsePanel;
+        bool collapsed;
+        public bool Collapsed
+        {
+            get => collapsed;
+            set
+            {
+                collapsed = value;
+                if (visibility != SplitPanelVisibility.Both) return;
+                Panel1Collapsed = value && collapsePanel == SplitCollapsePanel.Panel1;
+                Panel2Collapsed = value && collapsePanel == SplitCollapsePanel.Panel2;
+            }
+        }
 
         void ApplyPosition()
         {

@@ -11,6 +11,7 @@ namespace DevExpress.XtraEditors
     public enum LineLocation { Default }
     public enum NavigatorButtonsTextLocation { End, Center }
     public enum SplitFixedPanel { None, Panel2, Panel1 }
+    public enum SplitCollapsePanel { None, Panel1, Panel2 }
     public enum SplitPanelVisibility { Both, Panel1, Panel2 }
 }
 

@@ -78,6 +78,7 @@ namespace DevExpress.XtraEditors
         protected override void ApplyProperties()
         {
             base.ApplyProperties();
+            Box.BorderStyle = Properties.BorderStyle == BorderStyles.NoBorder ? BorderStyle.None : BorderStyle.Fixed3D;
             Box.SuspendLayout();
             foreach (var b in buttons) b.Dispose();
             buttons.Clear();
@@ -102,15 +103,14 @@ namespace DevExpress.XtraEditors
         {
             int n = buttons.Count;
             if (n == 0) return;
-            int cols = Properties.Columns > 0 ? Math.Min(Properties.Columns, n) : n;
             var area = Box.ClientSize;
-            // Columns 0 lays the items out by themselves: as many side by side as their captions fit.
-            int need = buttons.Max(b => TextRenderer.MeasureText(b.Text, b.Font).Width) + 24;
-            if (Properties.Columns <= 0) while (cols > 1 && area.Width / cols < need) cols--;
+            // Columns 0 takes as many rows of items as the height holds and puts the items side by side in them.
+            int itemH = Math.Max(20, buttons[0].Font.Height + 4), fit = Math.Max(1, area.Height / itemH);
+            int cols = Properties.Columns > 0 ? Math.Min(Properties.Columns, n) : (n + fit - 1) / fit;
             int rows = (n + cols - 1) / cols;
             int w = Math.Max(20, area.Width / cols), h = Math.Max(17, area.Height / rows);
             for (int i = 0; i < n; i++)
-                buttons[i].SetBounds(2 + (i % cols) * w, (i / cols) * h + Math.Max(0, (h - 20) / 2), w - 4, Math.Min(h, 20));
+                buttons[i].SetBounds(1 + (i % cols) * w, (i / cols) * h + Math.Max(0, (h - itemH) / 2), w - 1, Math.Min(h, itemH));
         }
 
         protected override void ShowValue(object value)
