@@ -29,8 +29,8 @@ for dll in tests/*/bin/Debug/*Tests.dll; do
   p=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -o 'passed="[0-9]*"' | grep -o '[0-9]*')
   f=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -oE ' (failed|errors)="[0-9]*"' | grep -o '[0-9]*' | awk '{s+=$1} END {print s+0}')
   # The screen tests answer modal dialogs on timers and idle events: a failed test runs once more alone, and counts as
-  # passed only when that run passes (both runs are printed above).
-  again=$(grep -o '<test name="[^"]*"[^>]*result="Fail"' "/tmp/$name.xml" | sed 's/<test name="\([^"]*\)".*/\1/')
+  # passed only when that run passes (both runs are printed above); a theory runs all its cases again.
+  again=$(grep -o '<test name="[^"]*"[^>]*result="Fail"' "/tmp/$name.xml" | sed 's/<test name="\([^"(]*\).*/\1/')
   [ "$rc" -ne 0 ] && [ -z "$again" ] && status=1
   for t in $again; do
     echo "once more: $t"
