@@ -71,7 +71,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (5124, 'codigo_producto', 'producto', 'Productos', 'SELECT * FROM busqueda_producto a'),
     (5125, 'codigo_producto', 'producto', 'Productos', 'SELECT * FROM busqueda_producto a'),
     (5126, 'iddistribucion', 'observacion', 'Ordenes de distribución', 'SELECT a.iddistribucion, COALESCE(NULLIF(a.observacion, ''''), CAST(a.iddistribucion AS varchar(20))) AS observacion, a.observacion AS observaciones, a.fecha_emision, a.idvendedor, a.idzona AS zona, a.flag_logistica, a.flag_tesoreria, a.idvoucher_liquidacion AS idvoucher, a.idauditoria, a.codigo_estado FROM orden_distribucion a'),
-    (5127, 'partida', 'descripcion', 'Partidas', 'SELECT a.* FROM m_partidas a WHERE a.codigo_estado = ''01'''),
+    (5127, 'partida', 'descripcion', 'Partidas', 'SELECT a.*, ''N'' AS flag_detraccion FROM m_partidas a WHERE a.codigo_estado = ''01'''),
     (5128, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
     (5129, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
     (5130, 'idmovimiento', 'movimiento_almacen', 'Movimientos de almacén', 'SELECT a.idmovimiento, a.movimiento_almacen, a.abreviado, a.entrada_salida, a.flag_ajuste, a.flag_compra, a.flag_transferencia FROM almacen_movimiento a WHERE a.codigo_estado = ''01'''),

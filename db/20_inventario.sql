@@ -166,6 +166,8 @@ INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abrevi
     (8, 'INGRESO POR CONSIGNACION', 'CONS-I', 'E', 7, 'N', 'N', 'S', 'N'),
     (9, 'INGRESO POR DEVOLUCION DE VENTA', 'DEV-VTA', 'E', 0, 'N', 'N', 'N', 'N');
 SELECT setval(pg_get_serial_sequence('mb_demo.almacen_movimiento', 'idmovimiento'), 9);
+-- Purchases and inventory adjustments are posted to the ledger (Kardex vs vouchers, 324/325, lists these)
+UPDATE mb_demo.almacen_movimiento SET flag_genera_voucher_contable = 'S' WHERE idmovimiento IN (1, 5, 6);
 INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT a.idalmacen, m.idmovimiento FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
 -- The administrator may read, write and annul every movement in the demo warehouses (only user Q edits privileges on screen)
 INSERT INTO mb_demo.almacen_privilegio (idalmacen, codigo_usuario, idmovimiento, flag_r, flag_w, flag_d) SELECT a.idalmacen, 'ADMIN', m.idmovimiento, 'S', 'S', 'S' FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;

@@ -100,8 +100,9 @@ INSERT INTO mb_demo.tipo_producto (tipo_producto, descripcion) VALUES (1, 'MERCA
 INSERT INTO mb_demo.familia_segmento_sunat (idsegmento_sunat, codigo_segmento, segmento_sunat) VALUES (1, '53', 'ROPA, MALETAS Y PRODUCTOS DE ASEO PERSONAL');
 INSERT INTO mb_demo.familia_familia_sunat (idfamilia_sunat, idsegmento_sunat, codigo_familia, familia_sunat) VALUES (1, 1, '5310', 'ROPA');
 INSERT INTO mb_demo.familia_clase_sunat (idclase_sunat, idfamilia_sunat, codigo_clase, clase_sunat) VALUES (1, 1, '531015', 'PANTALONES');
-INSERT INTO mb_demo.familia_categoria (idcategoria, categoria, abreviado, secuencia_categoria, idsegmento_sunat, cuenta_venta, cuenta_costo) VALUES
-    (1, 'ROPA', '10', 10, 1, '701111', '691111'), (2, 'CALZADO', '20', 20, 1, '701111', '691111');
+-- Sales and cost accounts of the seeded plan (db/70_contabilidad.sql), in the current year's plan (7: 2026)
+INSERT INTO mb_demo.familia_categoria (idcategoria, categoria, abreviado, secuencia_categoria, idsegmento_sunat, cuenta_venta, cuenta_costo, idplancontable) VALUES
+    (1, 'ROPA', '10', 10, 1, '7011', '6911', 7), (2, 'CALZADO', '20', 20, 1, '7011', '6911', 7);
 INSERT INTO mb_demo.familia_linea (idcategoria, idlinea, linea, abreviado, secuencia_linea, idfamilia_sunat) VALUES
     (1, 1, 'PANTALONES', '001', 1, 1), (1, 2, 'CAMISAS', '002', 2, 1), (2, 1, 'ZAPATILLAS', '001', 1, 1);
 INSERT INTO mb_demo.familia_sublinea (idcategoria, idlinea, idsublinea, sublinea, abreviado, secuencia_sublinea, idclase_sunat) VALUES

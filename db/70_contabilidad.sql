@@ -191,7 +191,7 @@ INSERT INTO mb_demo.plan_contable (idplancontable, anio, cuenta, descripcion, fl
     ('40111', 'IGV CUENTA PROPIA', 'S', 'N', 'N', 'N', '01'), ('4212', 'FACTURAS POR PAGAR EMITIDAS', 'S', 'N', 'S', 'S', '01'),
     ('6011', 'MERCADERIAS', 'S', 'S', 'N', 'N', '01'), ('6361', 'SERVICIOS BASICOS', 'S', 'S', 'N', 'N', '01'),
     ('7011', 'VENTA DE MERCADERIAS', 'S', 'N', 'N', 'N', '01'), ('7761', 'DIFERENCIA DE CAMBIO GANANCIA', 'S', 'N', 'N', 'N', '01'),
-    ('6761', 'DIFERENCIA DE CAMBIO PERDIDA', 'S', 'N', 'N', 'N', '01')) AS c(cuenta, descripcion, ult, cc, aux, doc, mon) ON CONFLICT DO NOTHING;
+    ('6761', 'DIFERENCIA DE CAMBIO PERDIDA', 'S', 'N', 'N', 'N', '01'), ('6911', 'COSTO DE VENTAS MERCADERIAS', 'S', 'N', 'N', 'N', '01')) AS c(cuenta, descripcion, ult, cc, aux, doc, mon) ON CONFLICT DO NOTHING;
 UPDATE mb_demo.plan_contable SET cuenta_padre = '10' WHERE cuenta LIKE '10_%';
 
 INSERT INTO mb_demo.plan_contable (idplancontable, anio, cuenta, descripcion, flag_ultimonivel, auxiliar_obligatorio, documento_obligatorio, codigo_moneda)

@@ -223,7 +223,7 @@ Partial Public Class Tran_Liquidacion_No_Registrado
         BE.No_Registrado = "S"
         BE.Ingreso = chIngreso.EditValue
         BE.Codigo_Banco = "" : BE.Cuenta_Banco = ""
-        For Each Fila As DataRow In TB_Banco_Cuenta.Select("indice='" & Replace(CStr(cbBancoCuenta.EditValue), "'", "''") & "'")
+        For Each Fila As DataRow In TB_Banco_Cuenta.Select("indice=" & Val(cbBancoCuenta.EditValue & ""))
             BE.Codigo_Banco = Fila("codigo_banco")
             BE.Cuenta_Banco = Fila("cuenta_banco")
         Next

@@ -10,6 +10,8 @@ Public Class Agente_Percepcion_BL
         Using l As New Datos.Lote()
             l.Ejecutar("DELETE FROM agente_percepcion")
             For Each BE In Lista
+                ' A file with Windows line ends, split on CR, leaves the LF at the start of each line.
+                BE.RUC = If(BE.RUC, "").Trim()
                 If l.Ejecutar("UPDATE agente_percepcion SET razon_social = @Razon_Social WHERE ruc = @RUC", Datos.DeBE(BE)) = 0 Then
                     l.Ejecutar("INSERT INTO agente_percepcion (ruc, razon_social) VALUES (@RUC, @Razon_Social)", Datos.DeBE(BE))
                 End If

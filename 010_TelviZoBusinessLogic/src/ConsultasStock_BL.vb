@@ -138,11 +138,12 @@ Public Class ConsultasStock_BL
     End Function
 
     ''' <summary>Exits charged to budget items (partida) in the dates; Filtro is given SQL (aliases k, d).</summary>
+    ' The kardex is h, as the screen's warehouse filter (AnalisisPartidas) names it.
     Public Shared Function AnalisisPartidas(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla("SELECT k.fecha, al.almacen, CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS documento, d.partida, " &
-            "d.partida AS partida_nombre, d.codigo_producto, " & Prod & ", d.cantidad, d.costo_movimiento, d.costo_movimientod FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
-            "LEFT JOIN almacen al ON al.idalmacen = k.idalmacen LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE k.codigo_estado <> '05' AND k.tipo_movimiento = 'S' " &
-            "AND COALESCE(d.partida, '') <> '' AND k.fecha >= @d AND k.fecha < @h" & Datos.Filtro(Filtro) & " ORDER BY k.fecha",
+        Return Datos.Tabla("SELECT h.fecha, al.almacen, CAST(h.numero_serie AS varchar(10)) || '-' || CAST(h.numero_documento AS varchar(20)) AS documento, d.partida, " &
+            "d.partida AS partida_nombre, d.codigo_producto, " & Prod & ", d.cantidad, d.costo_movimiento, d.costo_movimientod FROM kardex h JOIN detalle_kardex d ON d.idkardex = h.idkardex " &
+            "LEFT JOIN almacen al ON al.idalmacen = h.idalmacen LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE h.codigo_estado <> '05' AND h.tipo_movimiento = 'S' " &
+            "AND COALESCE(d.partida, '') <> '' AND h.fecha >= @d AND h.fecha < @h" & Datos.Filtro(Filtro) & " ORDER BY h.fecha",
             "@d", Kardex_BL.Fecha(Desde, Desde0).Date, "@h", Kardex_BL.Fecha(Hasta, Today).Date.AddDays(1))
     End Function
 

@@ -11,8 +11,11 @@ Public Class Detraccion_Tipo_Bien_Servicio_BL
                   New Detraccion_Tipo_Bien_Servicio_BE)
     End Function
 
+    ''' <summary>Inserts the kind; one that comes with no code of its own (the screen's new record) takes the next number.</summary>
     Public Shared Function Nuevo(ByVal BE As Detraccion_Tipo_Bien_Servicio_BE) As Boolean
         BE.IdAuditoria = Datos.Auditar(0, "CREACION")
+        If String.IsNullOrEmpty(BE.Codigo_Detraccion) Then BE.Codigo_Detraccion = CStr(Datos.Escalar("SELECT LPAD(CAST(COALESCE(MAX(CAST(codigo_detraccion AS int)), 0) + 1 AS varchar(3)), 3, '0') " &
+            "FROM detraccion_tipo_bien_servicio WHERE codigo_detraccion ~ '^[0-9]+$'"))
         Return Datos.Ejecutar("INSERT INTO detraccion_tipo_bien_servicio (codigo_detraccion, descripcion, porcentaje, flag_editar_porcentaje, flag_editar_importe, tope_detraccion, " &
                               "codigo_estado, idauditoria) VALUES (@Codigo_Detraccion, @Descripcion, @Porcentaje, @Flag_Editar_Porcentaje, @Flag_Editar_Importe, @Tope_Detraccion, " &
                               "COALESCE(@Codigo_Estado, '01'), @IdAuditoria)", Datos.DeBE(BE)) > 0

@@ -368,7 +368,9 @@ Public Class DocumentoVenta_BL
                 l.Ejecutar("INSERT INTO movimiento_caja_venta (idtransaccion, secuencia_movimiento, fecha, codigo_forma_pagoventa, codigo_moneda, tipo_cambio, importe_total, importe_mn, " &
                            "importe_me, codigo_ap, codigo_banco, cuenta_banco, nc_documento, nc_fecha, nc_saldo, nc_origen, codigo_movimiento_caja_ref, codigo_transaccion_ref, " &
                            "flag_nc_otro_pos, gift_card, gift_saldo, gift_fecha, tarjeta_cuotas, idvale) VALUES (@id, @Secuencia_Movimiento, COALESCE(@Fecha, CURRENT_TIMESTAMP), " &
-                           "@Codigo_Forma_PagoVenta, COALESCE(@Codigo_Moneda, '01'), @Tipo_Cambio, @Importe_Total, @importe_mn, @importe_me, @Codigo_AP, COALESCE(@Codigo_banco, @banco), " &
+                           "@Codigo_Forma_PagoVenta, COALESCE(@Codigo_Moneda, '01'), @Tipo_Cambio, @Importe_Total, " &
+                           "COALESCE(NULLIF(@importe_mn, 0), CASE WHEN @Codigo_Moneda = '02' THEN @Importe_Total * @Tipo_Cambio ELSE @Importe_Total END), " &
+                           "COALESCE(NULLIF(@importe_me, 0), CASE WHEN @Codigo_Moneda = '02' THEN @Importe_Total ELSE @Importe_Total / NULLIF(@Tipo_Cambio, 0) END, 0), @Codigo_AP, COALESCE(@Codigo_banco, @banco), " &
                            "COALESCE(@Cuenta_banco, @cuenta), @NC_Documento, @NC_Fecha, @NC_Saldo, @NC_Origen, @Codigo_Movimiento_Caja_Ref, @Codigo_Transaccion_Ref, " &
                            "COALESCE(@Flag_NC_Otro_Pos, 'N'), @Gift_Card, @Gift_Saldo, @Gift_Fecha, @Tarjeta_Cuotas, @idvale)",
                            Datos.DeBE(m, "@id", id, "@banco", BE.Codigo_Banco, "@cuenta", BE.Cuenta_Banco))

@@ -74,7 +74,9 @@ Public Class Documento_Caja_BL
 
     ''' <summary>A collection on a credit document: its payments (BE.Movimientos) are added to the document and, once paid in full, the
     ''' document is cancelled (12).</summary>
-    Public Shared Function NuevoMovimiento(ByVal BE As Documento_Caja_BE, ByVal BE_Mov_CajaVenta As Object) As Boolean
+    ''' <summary>Records the collection's payments on the document, settles its balance and, when the screen prepared one (Grabar), the cash it
+    ''' leaves in the register (movimiento_caja).</summary>
+    Public Shared Function NuevoMovimiento(ByVal BE As Documento_Caja_BE, ByVal BE_Mov_CajaVenta As Movimiento_Caja_Venta_BE) As Boolean
         Dim id = If(BE.Codigo_Movimiento_Caja > 0, BE.Codigo_Movimiento_Caja, BE.Idtransaccion)
         If id = 0 OrElse BE.Movimientos Is Nothing OrElse BE.Movimientos.Count = 0 Then Return False
         Using l As New Datos.Lote()
@@ -84,16 +86,25 @@ Public Class Documento_Caja_BL
             Next
             DocumentoVenta_BL.GrabarMovimientos(l, BE, Nothing, id)
             Saldar(l, id)
+            If BE_Mov_CajaVenta IsNot Nothing AndAlso BE_Mov_CajaVenta.Grabar Then
+                l.Ejecutar("INSERT INTO movimiento_caja (codigo_banco, cuenta_banco, fecha, glosa, codigo_moneda, codigo_tipo_movimientocaja, codigo_movimiento_caja, tipo_cambio, " &
+                           "indicador, importe, flag_automatico, codigo_vale, idsucursal, usuario) VALUES (@Codigo_Banco, @Cuenta_Banco, @Fecha, @Glosa, @Codigo_Moneda, " &
+                           "@Codigo_Tipo_MovimientoCaja, @id, @Tipo_Cambio, @Indicador, @Importe, COALESCE(@Flag_Automatico, 'S'), @Codigo_Vale, @s, @u)",
+                           Datos.DeBE(BE_Mov_CajaVenta, "@id", id, "@s", Datos.IdSucursal(), "@u", Datos.Usuario()))
+            End If
             l.Confirmar()
         End Using
         Return True
     End Function
 
-    ''' <summary>Cancels (12) the credit document whose payments (but the credit form 017) reach its total.</summary>
+    ''' <summary>Cancels (12, on the day) the credit document whose payments (but the credit form 017), each in the document's currency at its
+    ''' exchange rate, reach its total; one not yet paid off stays pending (09).</summary>
     Friend Shared Sub Saldar(l As Datos.Lote, id As Integer)
-        l.Ejecutar("UPDATE cabecera_documento SET codigo_estado = '12', fecha_cancelacion = CURRENT_TIMESTAMP, importe_acuenta = p.pagado FROM (SELECT SUM(importe_total) AS pagado " &
-                   "FROM movimiento_caja_venta WHERE idtransaccion = @id AND codigo_forma_pagoventa <> '017') p WHERE idtransaccion = @id", "@id", id)
-        l.Ejecutar("UPDATE cabecera_documento SET codigo_estado = '09' WHERE idtransaccion = @id AND importe_acuenta < importe_total", "@id", id)
+        l.Ejecutar("UPDATE cabecera_documento c SET importe_acuenta = p.pagado, codigo_estado = CASE WHEN p.pagado >= c.importe_total THEN '12' ELSE '09' END, " &
+                   "fecha_cancelacion = CASE WHEN p.pagado >= c.importe_total THEN CURRENT_TIMESTAMP END FROM (SELECT COALESCE(SUM(CASE " &
+                   "WHEN COALESCE(y.codigo_moneda, '01') = COALESCE(d.codigo_moneda, '01') THEN y.importe_total WHEN y.codigo_moneda = '02' THEN y.importe_total * y.tipo_cambio " &
+                   "ELSE y.importe_total / NULLIF(y.tipo_cambio, 0) END), 0) AS pagado FROM movimiento_caja_venta y JOIN cabecera_documento d ON d.idtransaccion = y.idtransaccion " &
+                   "WHERE y.idtransaccion = @id AND y.codigo_forma_pagoventa <> '017') p WHERE c.idtransaccion = @id", "@id", id)
     End Sub
 
     Friend Shared Sub Partes(Documento As Object, ByRef Serie As Integer, ByRef Numero As Integer)

@@ -52,13 +52,12 @@ Public Class Documento_Recepcion_Programacion_BL
         Return True
     End Function
 
-    ' The receptions of TB (those ticked, when it has the column ok) belong to the schedule; the others leave it.
+    ' The receptions of TB (the schedule's grid, which has no mark of its own) belong to the schedule; the others leave it.
     Private Shared Sub Documentos(ByVal l As Datos.Lote, ByVal Codigo As String, ByVal TB As DataTable)
         If TB Is Nothing OrElse Not TB.Columns.Contains("codigo_recepcion") Then Return
         l.Ejecutar("UPDATE documentos_recepcion_cabecera SET codigo_programacion = '0', flag_programado = 'N' WHERE codigo_programacion = @c", "@c", Codigo)
         For Each r As DataRow In TB.Rows
             If r.RowState = DataRowState.Deleted Then Continue For
-            If TB.Columns.Contains("ok") AndAlso Not (Not IsDBNull(r("ok")) AndAlso CBool(r("ok"))) Then Continue For
             l.Ejecutar("UPDATE documentos_recepcion_cabecera SET codigo_programacion = @c, flag_programado = 'S', fecha_programacion = CURRENT_TIMESTAMP WHERE codigo_recepcion = @r",
                        "@c", Codigo, "@r", FilasCompras.Id(r("codigo_recepcion")))
         Next

@@ -43,8 +43,8 @@ Public Class Documento_Transaccion_BL
     Private Const Movimientos As String = "SELECT a.idtransaccion, a.movimiento, a.fecha, a.fecha_cobranza, a.codigo_forma_pagoventa, f.forma_pagoventa AS forma_pago, a.codigo_moneda, " &
         "a.importe, a.importe_mn, a.importe_me, a.importe_mn AS importe_soles, a.importe_me AS importe_dolares, a.tipo_cambio, a.importe_retenido, a.codigo_banco, a.cuenta_banco, " &
         "a.numero_cheque, a.banco_cheque, a.flag_cheque, a.glosa, a.documento_referencia, a.documento_referencia AS recibo_cobranza, a.iddistribucion, a.idpedido, a.idliquidacion, " &
-        "a.idvoucher, a.idvoucher_cobranza, a.flag_contabilizado, a.idvendedor, a.codigo_estado, a.idauditoria, c.documento, c.idpersona, c.codigo_documento, c.codigo_forpag " &
-        "FROM movimiento_documento a JOIN cabecera_documento c ON c.idtransaccion = a.idtransaccion " &
+        "a.idvoucher, a.idvoucher_cobranza, a.flag_contabilizado, a.idvendedor, a.codigo_estado, a.idauditoria, h.documento, h.idpersona, h.codigo_documento, h.codigo_forpag " &
+        "FROM movimiento_documento a JOIN cabecera_documento h ON h.idtransaccion = a.idtransaccion LEFT JOIN documento c ON c.codigo_documento = h.codigo_documento " &
         "LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = a.codigo_forma_pagoventa WHERE a.codigo_estado <> '05'"
 
     ''' <summary>Wholesale documents of the period (dates unset: all) with their balance; Filtro is given SQL over a (document),
@@ -67,8 +67,13 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>Documents sold on credit, with the collections of the period to account for.</summary>
     Public Shared Function Listar_Todos_Cabecera_Credito(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(Movimientos & " AND c.codigo_forpag <> '001' AND c.flag_pos = 'N'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_cobranza") & Datos.Filtro(Filtro) &
-                           " ORDER BY a.fecha_cobranza, a.idtransaccion", "@ini", FechaIni, "@fin", FechaFin)
+        ' With what its list (ContabilizarVentasCredito) shows: the document, its person, currency and branch's cost centre, and the unticked mark.
+        Dim lista = Movimientos.Replace("SELECT a.idtransaccion,", "SELECT c.abreviado || ' ' || h.documento AS doc, p.persona, p.numero_identidad, h.fecha_documento, " &
+            "h.fecha_documento AS fecha_venta, mo.abreviado AS mon, a.importe AS importe_total, a.importe_mn AS importe_total_soles, a.importe_me AS importe_total_dolares, " &
+            "s.centro_costo, 'N' AS ok, a.idtransaccion,").Replace(" WHERE a.codigo_estado <> '05'", " LEFT JOIN persona p ON p.idpersona = h.idpersona " &
+            "LEFT JOIN moneda mo ON mo.codigo_moneda = a.codigo_moneda LEFT JOIN m_sucursales s ON s.idsucursal = h.idsucursal WHERE a.codigo_estado <> '05'")
+        Return Datos.Booleano(Datos.Tabla(lista & " AND h.codigo_forpag <> '001' AND h.flag_pos = 'N'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_cobranza") & Datos.Filtro(Filtro) &
+                           " ORDER BY a.fecha_cobranza, a.idtransaccion", "@ini", FechaIni, "@fin", FechaFin), "ok")
     End Function
 
     ''' <summary>Lines of the document, with the sales account of the product's accounting line in the plan of the document's year
@@ -93,7 +98,7 @@ Public Class Documento_Transaccion_BL
     End Function
 
     Public Shared Function ListaTodosMovimientosPorFechas(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal IdVendedor As Object) As DataTable
-        Return Datos.Tabla(Movimientos & " AND (@v = 0 OR a.idvendedor = @v OR c.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin) & " ORDER BY a.fecha",
+        Return Datos.Tabla(Movimientos & " AND (@v = 0 OR a.idvendedor = @v OR h.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin) & " ORDER BY a.fecha",
                            "@ini", FechaIni, "@fin", FechaFin, "@v", CInt(Val(If(IdVendedor, 0))))
     End Function
 

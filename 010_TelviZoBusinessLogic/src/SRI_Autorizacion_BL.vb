@@ -11,8 +11,9 @@ Public Class SRI_Autorizacion_BL
                            "@d", CStr(If(Codigo_Documento, "")), "@hoy", Today)
     End Function
 
-    Public Shared Function Listar_Todos(ByVal IdEmpresa As Object) As DataTable
-        Return Datos.Tabla(Columnas & " WHERE a.idempresa = @e ORDER BY a.codigo_documento, a.numero_serie", "@e", CInt(Val(If(IdEmpresa, 0))))
+    ''' <summary>The company's own authorisations (Flag_Empresa True, the list's "Por Empresa") or the others'.</summary>
+    Public Shared Function Listar_Todos(ByVal Flag_Empresa As Object) As DataTable
+        Return Datos.Tabla(Columnas & " WHERE (a.idempresa = @e) = @propias ORDER BY a.codigo_documento, a.numero_serie", "@e", Datos.IdEmpresa(), "@propias", CBool(If(Flag_Empresa, True)))
     End Function
 
     ''' <summary>One authorisation of the document (SRI_Autorizacion_Edit), Nothing when none.</summary>

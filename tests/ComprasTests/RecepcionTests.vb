@@ -21,6 +21,10 @@ Public Class RecepcionTests
         Assert.Equal(118D, CDec(fila("neto_pagar_soles")))
         Assert.Equal("6361", Documento_Recepcion_BL.Listar_Todos_Detalles(id).Rows(0)("cuenta"))
         Assert.Equal("PROVEEDOR DEMO S.A.C.", fila("persona"))
+        ' A new schedule takes the unscheduled receptions its screen lists (codigo_programacion '0').
+        Dim codigo = Documento_Recepcion_Programacion_BL.Nuevo(New Documento_Recepcion_Programacion_BE With {.Fecha_Pago = Today, .Glosa = "PAGOS"},
+                                                               Documento_Recepcion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.codigo_recepcion=" & id))
+        Assert.Equal(CStr(codigo), Documento_Recepcion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.codigo_recepcion=" & id).Rows(0)("codigo_programacion"))
 
         Assert.True(Documento_Recepcion_BL.Rechaza(id, "SIN ORDEN", BE.IdAuditoria))
         Dim rechazado = Documento_Recepcion_BL.Obtener_Cabecera(id)

@@ -38,6 +38,35 @@ Public Class FinanzasContabilidadTests
         Assert.Equal(CStr(doc("codigo_documento")) = "003", doc("flag_notacredito") = "S")
         Assert.True(CDec(doc("porc_impuesto")) >= 0 AndAlso CInt(doc("idvoucher_cobranza")) >= 0 AndAlso CDec(doc("puntos_aplicados")) = 0)
         Assert.Equal("VE", Libro_Contable_BL.Obtener_Detalles("REGISTRO DE VENTAS").Codigo_Libro)
+        Assert.Equal(GetType(Boolean), Documento_Transaccion_BL.Listar_Todos_Cabecera_Credito(New Date(2000, 1, 1), New Date(2100, 1, 1), "c.flag_venta='S'").Columns("ok").DataType)
+    End Sub
+
+    <Fact>
+    Public Sub Cobranza_en_dos_monedas_salda_en_la_moneda_del_documento_y_deja_su_ingreso_de_caja()
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 567.7D,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
+            .Precio_Unitario = 567.7D, .Importe_Total = 567.7D}})}
+        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Dim Pago = Function(moneda As String, importe As Decimal) New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = "001", .Codigo_Moneda = moneda,
+            .Tipo_Cambio = 3.75D, .Importe_Total = importe, .Fecha = Today, .Flag_NC_Otro_Pos = "N"}
+        Dim BE As New Documento_Caja_BE With {.Codigo_Movimiento_Caja = doc.IdTransaccion, .Movimientos = New List(Of Documento_Caja_BE.MovimientoBE) From {Pago("01", 300D), Pago("02", 40D)}}
+        Dim cuenta = "CXC-" & doc.IdTransaccion
+        Dim caja As New Movimiento_Caja_Venta_BE With {.Grabar = True, .Codigo_Banco = "01", .Cuenta_Banco = cuenta, .Fecha = Now, .Glosa = "INGRESO DE DINERO POR VENTA",
+            .Codigo_Moneda = "01", .Codigo_Tipo_MovimientoCaja = "001", .Tipo_Cambio = 3.75D, .Indicador = 1, .Importe = 300D}
+        Assert.True(Documento_Caja_BL.NuevoMovimiento(BE, caja))
+
+        Dim leido = Documento_Caja_BL.ObtenerCabecera(doc.IdTransaccion)
+        Assert.Equal(450D, leido.Importe_ACuenta)
+        Assert.Equal("09", leido.Codigo_Estado)
+        Dim pagos = Documento_Caja_BL.Listar_Todos_Movimientos(doc.IdTransaccion, Nothing, Nothing)
+        Assert.Equal(150D, CDec(pagos.Select("codigo_moneda='02'")(0)("importe_mn")))
+        Assert.Equal(300D, CDec(ConsultasVentasCaja_BL.Listar_Cierre_Caja("01", cuenta, 1, 1, Today, Today).Select("codigo_forma_pagoventa='995'")(0)("imp_s")))
+    End Sub
+
+    <Fact>
+    Public Sub Consumo_por_partida_filtra_por_almacen()
+        Assert.NotNull(ConsultasStock_BL.AnalisisPartidas(New Date(2026, 1, 1), Today, "h.idalmacen=1"))
     End Sub
 
     <Fact>
@@ -70,7 +99,9 @@ Public Class FinanzasContabilidadTests
         Assert.True(Cuenta_Banco_BL.Nuevo(a))
         Assert.True(Cuenta_Banco_BL.Nuevo(b))
         Assert.Equal(CInt(a.Cuenta_Banco) + 1, CInt(b.Cuenta_Banco))
-        Assert.Equal("CAJA TEST B", Cuenta_Banco_BL.Lista_CB("a.codigo_banco='000' AND a.cuenta_banco='" & b.Cuenta_Banco & "'").Rows(0)("descripcion"))
+        Dim fila = Cuenta_Banco_BL.Lista_CB("a.codigo_banco='000' AND a.cuenta_banco='" & b.Cuenta_Banco & "'").Rows(0)
+        Assert.Equal("CAJA TEST B", fila("descripcion"))
+        Assert.Equal("9", fila("serie_documento"))
     End Sub
 
     <Fact>

@@ -27,4 +27,29 @@ Public Class TablasTests
         Assert.Equal("GERENCIA GENERAL", Centro_Costo_BL.Lista_CB_Detalles(0).Select("centro_costo='0101'")(0)("descripcion"))
     End Sub
 
+    <Fact>
+    Public Sub Agentes_de_percepcion_importados_de_un_archivo_con_fin_de_linea_CRLF()
+        Dim ruc = "20" & (Now.Ticks Mod 1000000000).ToString("000000000")
+        Assert.True(Agente_Percepcion_BL.Nuevo(New List(Of Agente_Percepcion_BE) From {New Agente_Percepcion_BE With {.RUC = vbLf & ruc, .Razon_Social = "AGENTE"}}))
+        Assert.NotEmpty(Agente_Percepcion_BL.Listar_Todos().Select("ruc='" & ruc & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub Autorizaciones_SRI_de_la_empresa_se_listan()
+        Dim numero = CStr(Now.Ticks Mod 1000000000)
+        Assert.True(SRI_Autorizacion_BL.Grabar(New SRI_Autorizacion_BE With {.Codigo_Documento = "001", .Establecimiento = 1, .Desde = 1, .Hasta = 100, .Autorizacion = numero,
+            .Fecha_Emision = Today, .Fecha_Caducidad = Today.AddYears(1)}, ""))
+        Assert.NotEmpty(SRI_Autorizacion_BL.Listar_Todos(True).Select("autorizacion='" & numero & "'"))
+        Assert.Empty(SRI_Autorizacion_BL.Listar_Todos(False).Select("autorizacion='" & numero & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub Tipos_de_detraccion_nuevos_toman_el_siguiente_codigo()
+        Dim Tipo = Function() New Detraccion_Tipo_Bien_Servicio_BE With {.Codigo_Detraccion = "", .Descripcion = "TIPO NUEVO", .Porcentaje = 10, .Flag_Editar_Porcentaje = "N", .Flag_Editar_Importe = "N"}
+        Dim a = Tipo(), b = Tipo()
+        Assert.True(Detraccion_Tipo_Bien_Servicio_BL.Nuevo(a))
+        Assert.True(Detraccion_Tipo_Bien_Servicio_BL.Nuevo(b))
+        Assert.Equal(CInt(a.Codigo_Detraccion) + 1, CInt(b.Codigo_Detraccion))
+    End Sub
+
 End Class
