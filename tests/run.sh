@@ -10,6 +10,9 @@ dotnet build TelviZo.sln -nologo -v q -clp:ErrorsOnly || { echo "0 passed, 1 fai
 bash stubs/SqlServer/start.sh >/dev/null || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/RabbitMQ/start.sh || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/WhatsApp/start.sh >/dev/null || { echo "0 passed, 1 failed"; exit 1; }
+# What start.sh prepares for the program: the folders its settings name and the company's certificate.
+grep -o '/var/lib/telvizo/[^"]*' 006_MantenimientosWin/src/App.config | sort -u | xargs mkdir -p
+bash stubs/Certificado/crear.sh >/dev/null
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :91 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!
   export DISPLAY=:91; trap 'kill $xvfb' EXIT
@@ -26,8 +29,8 @@ for dll in tests/*/bin/Debug/*Tests.dll; do
   p=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -o 'passed="[0-9]*"' | grep -o '[0-9]*')
   f=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -oE ' (failed|errors)="[0-9]*"' | grep -o '[0-9]*' | awk '{s+=$1} END {print s+0}')
   # The screen tests answer modal dialogs on timers and idle events: a failed test runs once more alone, and counts as
-  # passed only when that run passes (both runs are printed above).
-  again=$(grep -o '<test name="[^"]*"[^>]*result="Fail"' "/tmp/$name.xml" | sed 's/<test name="\([^"]*\)".*/\1/')
+  # passed only when that run passes (both runs are printed above); a theory runs all its cases again.
+  again=$(grep -o '<test name="[^"]*"[^>]*result="Fail"' "/tmp/$name.xml" | sed 's/<test name="\([^"(]*\).*/\1/')
   [ "$rc" -ne 0 ] && [ -z "$again" ] && status=1
   for t in $again; do
     echo "once more: $t"

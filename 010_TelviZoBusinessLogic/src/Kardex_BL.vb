@@ -8,7 +8,7 @@ Public Class Kardex_BL
 
     Friend Const Cabecera As String = "SELECT a.idkardex, a.idempresa, a.idalmacen, al.almacen, a.codigo_documento, a.numero_serie, a.numero_documento, " &
         "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha, a.fecha_traslado, a.idmovimiento, " &
-        "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, a.codigo_moneda, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
+        "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, COALESCE(NULLIF(a.nombre, ''), (SELECT pp.persona FROM persona pp WHERE pp.idpersona = a.idpersona)) AS persona, a.codigo_moneda, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
         "a.idkardex_referencia, a.idkardex_origen, a.idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, " &
         "a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, a.flag_recepcionado, a.obs_recepcionado, " &
         "a.flag_consignacion, a.flag_impreso, a.folio, a.glosa, a.codigo_estado, e.estado, a.idvoucher, a.usuario_creador, a.idauditoria, " &
@@ -53,7 +53,7 @@ Public Class Kardex_BL
     ''' <summary>Weighted average cost of the product's entries in the warehouse (in soles, or in dollars for moneda 002).</summary>
     Friend Shared Function Costo(Codigo_Producto As Object, IdAlmacen As Object, Optional Moneda As Object = Nothing) As Decimal
         Dim col = If(CStr(If(Moneda, "")) = "002", "d.costo_movimientod", "d.costo_movimiento")
-        Return CDec(Val(If(Datos.Escalar("SELECT SUM(d.cantidad * " & col & ") / NULLIF(SUM(d.cantidad), 0) " & Movs & " AND k.tipo_movimiento = 'E' " &
+        Return CDec(Val(If(Datos.Escalar("SELECT SUM(" & col & ") / NULLIF(SUM(d.cantidad), 0) " & Movs & " AND k.tipo_movimiento = 'E' " &
                                        "AND d.codigo_producto = @p AND (@a = 0 OR k.idalmacen = @a) AND " & col & " > 0", "@p", CStr(If(Codigo_Producto, "")), "@a", Id(IdAlmacen)), 0)))
     End Function
 
@@ -137,8 +137,15 @@ Public Class Kardex_BL
                 "NULLIF(@Idkardex_referencia, 0), NULLIF(@Idmaquinaria, 0), @Partida, @numero_lote, @Glosa_detalle, @Porc_descuento, @Importe_subtotal, @Importe_impuesto, COALESCE(@Codigo_Estado, '01'))",
                 Datos.DeBE(d, "@k", BE.IdKardex, "@n", If(d.Secuencia > 0, d.Secuencia, n)))
         Next
+        Saldos(l, BE.IdKardex, 1)
         Return BE.IdKardex
     End Function
+
+    ''' <summary>Moves almacen_saldo by the lines of the stored document (not annulled): Signo 1 as it is saved, -1 before it is replaced, annulled or deleted.</summary>
+    Private Shared Sub Saldos(l As Datos.Lote, IdKardex As Integer, Signo As Integer)
+        AlmacenSaldos_Asincrono_BL.MoverDocumento(l, Signo, "SELECT k.idalmacen, d.codigo_producto, COALESCE(" & Stock & ", 0) " & Movs &
+                                                  " AND k.idkardex = @k GROUP BY k.idalmacen, d.codigo_producto", "@k", IdKardex)
+    End Sub
 
     ''' <summary>Saves the document; BEMovInverso, when given, is the opposite document of a transfer (the entry into the destination),
     ''' saved with the same lines and linked to it; BE_Req, when given, gets the quantities served, and so do the purchase orders of the lines; EnvioMQ (an EnviarColaMQ of 008),
@@ -183,6 +190,7 @@ Public Class Kardex_BL
         Dim idk = BE.IdKardex, aud = l.Auditar(BE.IdAuditoria, "MODIFICACION")
         Dim viejo = l.Tabla("SELECT numero_documento, tipo_movimiento FROM kardex WHERE idkardex = @k", "@k", idk)
         If viejo.Rows.Count = 0 Then Return
+        Saldos(l, idk, -1)
         l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", idk)
         l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", idk)
         BE.IdAuditoria = aud
@@ -218,8 +226,13 @@ Public Class Kardex_BL
 
     ''' <summary>Annuls the document (state 05) and the documents made from it (its opposite entry).</summary>
     Public Shared Function Anula(ByVal IdKardex As Object, ByVal IdAuditoria As Object, ByVal Documento As Object, ByVal IdAlmacen As Object, ByVal IdVoucher As Object) As Boolean
-        Dim aud = Datos.Auditar(Id(IdAuditoria), "ANULACION", CStr(If(Documento, "")))
-        Return Datos.Ejecutar("UPDATE kardex SET codigo_estado = '05', idauditoria = @aud WHERE idkardex = @k AND codigo_estado <> '05'", "@k", Id(IdKardex), "@aud", aud) > 0
+        Using l As New Datos.Lote()
+            Dim aud = l.Auditar(Id(IdAuditoria), "ANULACION", CStr(If(Documento, "")))
+            Saldos(l, Id(IdKardex), -1)
+            Dim n = l.Ejecutar("UPDATE kardex SET codigo_estado = '05', idauditoria = @aud WHERE idkardex = @k AND codigo_estado <> '05'", "@k", Id(IdKardex), "@aud", aud)
+            l.Confirmar()
+            Return n > 0
+        End Using
     End Function
 
     ''' <summary>The same from a list screen, which gives the id and the audit trail only.</summary>
@@ -241,6 +254,7 @@ Public Class Kardex_BL
 
     Public Shared Function EliminaDocumento(ByVal IdKardex As Object) As Boolean
         Using l As New Datos.Lote()
+            Saldos(l, Id(IdKardex), -1)
             l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", Id(IdKardex))
             Dim n = l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", Id(IdKardex))
             l.Confirmar()
@@ -268,11 +282,11 @@ Public Class Kardex_BL
     ''' Filtro is given SQL over the document (alias a) and the line (d).</summary>
     Public Shared Function Listar_Movimientos(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT a.idkardex, a.idmovimiento, m.movimiento_almacen AS movimiento, a.tipo_movimiento, d.codigo_producto, p.producto, d.codigo_unimed AS unidad_medida, " &
-            "d.cantidad, d.cantidad * d.costo_movimiento AS costo_soles, d.cantidad * d.costo_movimientod AS costo_dolares, p.categoria, p.linea, p.sublinea, p.codigo_padre, " &
+            "d.cantidad, d.costo_movimiento AS costo_soles, d.costo_movimientod AS costo_dolares, p.categoria, p.linea, p.sublinea, p.codigo_padre, " &
             "a.tipo_cambio_almacen AS tipo_cambio, CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, al.almacen, " &
             "CASE WHEN a.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS entradas, CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS salidas, " &
-            "CASE WHEN a.tipo_movimiento = 'E' THEN d.cantidad * d.costo_movimiento ELSE 0 END AS costo_entrada, " &
-            "CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad * d.costo_movimiento ELSE 0 END AS costo_salida, ad.almacen AS almacen_destino, ao.almacen AS almacen_origen, " &
+            "CASE WHEN a.tipo_movimiento = 'E' THEN d.costo_movimiento ELSE 0 END AS costo_entrada, " &
+            "CASE WHEN a.tipo_movimiento = 'S' THEN d.costo_movimiento ELSE 0 END AS costo_salida, ad.almacen AS almacen_destino, ao.almacen AS almacen_origen, " &
             "a.fecha, a.numero_documento_factura AS referencia, a.glosa FROM kardex a INNER JOIN detalle_kardex d ON d.idkardex = a.idkardex " &
             "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen ad ON ad.idalmacen = a.idalmacen_destino " &
             "LEFT JOIN almacen ao ON ao.idalmacen = a.idalmacen_origen LEFT JOIN almacen_movimiento m ON m.idmovimiento = a.idmovimiento " &
@@ -298,11 +312,12 @@ Public Class Kardex_BL
         Return Datos.Ejecutar("UPDATE kardex SET flag_impreso = 'S' WHERE idkardex = @k", "@k", Id(IdKardex)) > 0
     End Function
 
-    ''' <summary>Stock of each product in the warehouse (stock, and cantidad as its callers read it): R (real, all documents) or D (available: less the active separations).</summary>
+    ''' <summary>Stock of each product in the warehouse (stock, and cantidad as its callers read it): R (real, all documents) or D (available: less the active separations);
+    ''' warehouse 0: one row per product, its stock in all the warehouses.</summary>
     Public Function StockActual(Optional ByVal TipoStock As Object = "R", Optional ByVal IdAlmacen As Object = 0) As DataTable
-        Return Datos.Tabla("SELECT x.*, x.stock AS cantidad FROM (SELECT d.codigo_producto, k.idalmacen, " & Stock & " - CASE WHEN @t = 'D' THEN COALESCE((SELECT SUM(s.cantidad) FROM separacion_stock_detalle s " &
+        Return Datos.Tabla(If(Id(IdAlmacen) = 0, "SELECT x.codigo_producto, 0 AS idalmacen, SUM(x.stock) AS stock, SUM(x.stock) AS cantidad", "SELECT x.*, x.stock AS cantidad") & " FROM (SELECT d.codigo_producto, k.idalmacen, " & Stock & " - CASE WHEN @t = 'D' THEN COALESCE((SELECT SUM(s.cantidad) FROM separacion_stock_detalle s " &
             "JOIN separacion_stock c ON c.idseparacion = s.idseparacion WHERE c.codigo_estado = '01' AND s.codigo_producto = d.codigo_producto AND c.idalmacen = k.idalmacen), 0) ELSE 0 END AS stock " &
-            Movs & " AND (@a = 0 OR k.idalmacen = @a) GROUP BY d.codigo_producto, k.idalmacen) x", "@t", CStr(If(TipoStock, "R")), "@a", Id(IdAlmacen))
+            Movs & " AND (@a = 0 OR k.idalmacen = @a) GROUP BY d.codigo_producto, k.idalmacen) x" & If(Id(IdAlmacen) = 0, " GROUP BY x.codigo_producto", ""), "@t", CStr(If(TipoStock, "R")), "@a", Id(IdAlmacen))
     End Function
 
     Public Shared Function buscarStock(ByVal Codigo_Producto As Object, ByVal IdAlmacen As Object) As Decimal
@@ -350,12 +365,17 @@ Public Class Kardex_BL
 
     ''' <summary>Exits (guides) with quantities not yet invoiced; Filtro is given SQL over the header (alias a).</summary>
     Public Shared Function salidasPorFacturar(ByVal IdAlmacen As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla(Cabecera & " AND a.tipo_movimiento = 'S' AND a.codigo_estado <> '05' AND (@a = 0 OR a.idalmacen = @a) AND EXISTS (SELECT 1 FROM detalle_kardex x " &
-                           "WHERE x.idkardex = a.idkardex AND x.cantidad > x.cantidad_facturada)" & Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
+        Return Datos.Tabla(Cabecera & PorFacturar & Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
     End Function
 
+    Private Const PorFacturar As String = " AND a.tipo_movimiento = 'S' AND a.codigo_estado <> '05' AND (@a = 0 OR a.idalmacen = @a) AND EXISTS (SELECT 1 FROM detalle_kardex x " &
+        "WHERE x.idkardex = a.idkardex AND x.cantidad > x.cantidad_facturada)"
+
+    ''' <summary>The same guides with the order their lines serve (rc: idpedido), which the wholesale screen's filter and lines read.</summary>
     Public Shared Function salidasPorFacturarMayorista(ByVal IdAlmacen As Object, ByVal Filtro As Object) As DataTable
-        Return salidasPorFacturar(IdAlmacen, Filtro)
+        Return Datos.Tabla("SELECT a.*, rc.idpedido, (SELECT p.comentario FROM pedido p WHERE p.idpedido = rc.idpedido) AS comentario FROM (" & Cabecera & PorFacturar & ") a " &
+                           "LEFT JOIN (SELECT x.idkardex, MAX(x.idpedido) AS idpedido FROM detalle_kardex x GROUP BY x.idkardex) rc ON rc.idkardex = a.idkardex WHERE 1 = 1" &
+                           Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
     End Function
 
     ''' <summary>Marks the lines of the purchase order's entries as served: each order line's cantidad_atendida is the quantity received.</summary>
@@ -405,8 +425,8 @@ Public Class Kardex_BL
     Public Shared Function traerDetallePorCliente(ByVal IdPersona As Object, ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT d.idkardex, d.secuencia, f.idalmacen, f.fecha AS fecha_emision, CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS documento, " &
             "CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS guia_remision, f.nombre AS persona, f.codigo_moneda, d.codigo_producto, p.producto, " &
-            "d.codigo_unimed, d.cantidad - d.cantidad_facturada - d.cantidad_devuelta AS cantidad, d.cantidad_devuelta, d.cantidad_facturada, d.precio_unitario, d.costo_movimiento AS costo_unit_soles, " &
-            "d.costo_movimientod AS costo_unit_dolares, 0 AS porc_descuento, d.importe_total FROM kardex f JOIN detalle_kardex d ON d.idkardex = f.idkardex " &
+            "d.codigo_unimed, d.cantidad - d.cantidad_facturada - d.cantidad_devuelta AS cantidad, d.cantidad_devuelta, d.cantidad_facturada, d.precio_unitario, d.costo_movimiento / NULLIF(d.cantidad, 0) AS costo_unit_soles, " &
+            "d.costo_movimientod / NULLIF(d.cantidad, 0) AS costo_unit_dolares, 0 AS porc_descuento, d.importe_total FROM kardex f JOIN detalle_kardex d ON d.idkardex = f.idkardex " &
             "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE f.idpersona = @p AND f.flag_consignacion = 'S' AND f.tipo_movimiento = 'S' AND f.codigo_estado <> '05'" &
             Datos.Filtro(Filtro) & " ORDER BY f.fecha, d.idkardex, d.secuencia", "@p", Id(IdPersona))
     End Function
@@ -464,12 +484,20 @@ Public Class Kardex_BL
             "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
     End Function
 
-    ''' <summary>Exits of the distribution order (kardex.idorden) against what came back, per product.</summary>
+    ''' <summary>The guides of the distribution orders (kardex.iddistribucion; 0: all), one row per guide and product: what went out (1. SALIDA)
+    ''' and what came back (2. INGRESO), in units (cantidad, also in cajas until the screen splits them by presentation); Filtro is given SQL over a.</summary>
     Public Shared Function analisisLiquidacionPorOD(ByVal IdOrden As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla("SELECT k.idorden, d.codigo_producto, p.producto, SUM(CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END) AS despachado, " &
-            "SUM(CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END) AS devuelto, SUM(CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE -d.cantidad END) AS liquidado " &
-            "FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE k.codigo_estado <> '05' " &
-            "AND (@o = 0 OR k.idorden = @o)" & Datos.Filtro(Filtro) & " GROUP BY k.idorden, d.codigo_producto, p.producto ORDER BY k.idorden, p.producto", "@o", Id(IdOrden))
+        Return Datos.Tabla("SELECT a.* FROM (SELECT k.iddistribucion, e.estado AS estado_od, CAST(k.fecha AS date) AS fecha, k.fecha AS fecha_emision, dc.documento AS tipo_documento, " &
+            "CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS numero_documento, v.vendedor, COALESCE(k.nombre, pe.persona) AS persona, " &
+            "k.usuario_creador, CASE WHEN k.tipo_movimiento = 'S' THEN '1. SALIDA' ELSE '2. INGRESO' END AS tipo_movimiento, d.codigo_producto, p.producto, p.codigo_barras, " &
+            "p.codigo_unimed, u.unidad_medida, p.codigo_categoria AS idcategoria, p.categoria, p.linea, p.sublinea, SUM(d.cantidad) AS cantidad, SUM(d.cantidad) AS cajas, " &
+            "CAST(0 AS numeric(18,4)) AS botellas, CAST(0 AS numeric(18,4)) AS saldo_cajas, CAST(0 AS numeric(18,4)) AS saldo_botellas FROM kardex k " &
+            "JOIN detalle_kardex d ON d.idkardex = k.idkardex JOIN orden_distribucion o ON o.iddistribucion = k.iddistribucion LEFT JOIN estado e ON e.codigo_estado = o.codigo_estado " &
+            "LEFT JOIN vendedor v ON v.codigo_vendedor = o.idvendedor LEFT JOIN persona pe ON pe.idpersona = k.idpersona LEFT JOIN documento dc ON dc.codigo_documento = k.codigo_documento " &
+            "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto LEFT JOIN unidad_medida u ON u.codigo_unimed = p.codigo_unimed WHERE k.codigo_estado <> '05' " &
+            "AND (@o = 0 OR k.iddistribucion = @o) GROUP BY k.idkardex, k.iddistribucion, e.estado, k.fecha, dc.documento, k.numero_serie, k.numero_documento, v.vendedor, k.nombre, " &
+            "pe.persona, k.usuario_creador, k.tipo_movimiento, d.codigo_producto, p.producto, p.codigo_barras, p.codigo_unimed, u.unidad_medida, p.codigo_categoria, p.categoria, " &
+            "p.linea, p.sublinea) a WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY a.iddistribucion, a.tipo_movimiento, a.producto", "@o", Id(IdOrden))
     End Function
 
     Public Shared Function liquidacionDevoluciones(ByVal IdOrden As Object) As DataTable
@@ -478,16 +506,16 @@ Public Class Kardex_BL
 
     ''' <summary>Exits charged to the work order (kardex.idot), valued at their cost.</summary>
     Public Shared Function traerConsumosPorOT(ByVal IdOT As Object) As DataTable
-        Return Datos.Tabla("SELECT d.codigo_producto, p.producto, d.cantidad, d.costo_movimiento, d.cantidad * d.costo_movimiento AS importe, k.fecha, k.idkardex FROM kardex k " &
+        Return Datos.Tabla("SELECT d.codigo_producto, p.producto, d.cantidad, d.costo_movimiento / NULLIF(d.cantidad, 0) AS costo_movimiento, d.costo_movimiento AS importe, k.fecha, k.idkardex FROM kardex k " &
             "JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE k.idot = @ot AND k.tipo_movimiento = 'S' " &
             "AND k.codigo_estado <> '05' ORDER BY k.fecha", "@ot", Id(IdOT))
     End Function
 
-    ''' <summary>Copies the import's unit costs (TB: idkardex, codigo_producto, costo_unitario_soles, costo_unitario_dolares) onto the entry lines.</summary>
+    ''' <summary>Values the entry lines at the import's unit costs (TB: idkardex, codigo_producto, costo_unitario_soles, costo_unitario_dolares).</summary>
     Public Shared Function recalculaCostosPorImportacion(ByVal TB As DataTable, ByVal IdAuditoria As Object) As Boolean
         Using l As New Datos.Lote()
             For Each r As DataRow In TB.Rows
-                l.Ejecutar("UPDATE detalle_kardex SET costo_movimiento = @s, costo_movimientod = @d WHERE idkardex = @k AND codigo_producto = @p",
+                l.Ejecutar("UPDATE detalle_kardex SET costo_movimiento = @s * cantidad, costo_movimientod = @d * cantidad WHERE idkardex = @k AND codigo_producto = @p",
                            "@k", Id(r("idkardex")), "@p", CStr(r("codigo_producto")), "@s", CDec(Val(If(TB.Columns.Contains("costo_unitario_soles"), r("costo_unitario_soles"), 0).ToString())),
                            "@d", CDec(Val(If(TB.Columns.Contains("costo_unitario_dolares"), r("costo_unitario_dolares"), 0).ToString())))
             Next
