@@ -169,6 +169,8 @@ INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abrevi
 INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abreviado, entrada_salida, idmovimiento_inverso, flag_valorizar, flag_transformaciones) VALUES
     (10, 'TRANSFORMACION (SALIDA)', 'TRA-S', 'S', 11, 'N', 'S'), (11, 'TRANSFORMACION (INGRESO)', 'TRA-I', 'E', 10, 'S', 'S');
 SELECT setval(pg_get_serial_sequence('mb_demo.almacen_movimiento', 'idmovimiento'), 11);
+-- Purchases and inventory adjustments are posted to the ledger (Kardex vs vouchers, 324/325, lists these)
+UPDATE mb_demo.almacen_movimiento SET flag_genera_voucher_contable = 'S' WHERE idmovimiento IN (1, 5, 6);
 INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT a.idalmacen, m.idmovimiento FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
 -- The administrator may read, write and annul every movement in the demo warehouses (only user Q edits privileges on screen)
 INSERT INTO mb_demo.almacen_privilegio (idalmacen, codigo_usuario, idmovimiento, flag_r, flag_w, flag_d) SELECT a.idalmacen, 'ADMIN', m.idmovimiento, 'S', 'S', 'S' FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
