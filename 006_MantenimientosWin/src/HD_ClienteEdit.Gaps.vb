@@ -31,7 +31,6 @@ Partial Public Class HD_ClienteEdit
                 txtEmail.EditValue = BE.EMail1
                 txtTelefono.EditValue = BE.Telefono
                 txtCelular.EditValue = BE.Movil
-                txtCumpleanio.EditValue = BE.Cumpleanio
                 txtDia.EditValue = BE.Cumpleanio_dia
                 If Val(BE.Cumpleanio_mes) > 0 Then cbMes.EditValue = CType(CInt(Val(BE.Cumpleanio_mes)), Definiciones.eMeses)
                 Dim canal = Persona_BL.traerCanalCliente(_Id_Registro)

@@ -44,6 +44,8 @@ Public Class Man_Incidente_Ticket_Edit
             If filas.Length > 0 Then
                 Dim r = filas(0)
                 cboIncidente.Properties.NullText = CStr(If(IsDBNull(r("TIPO_INCIDENTE")), "", r("TIPO_INCIDENTE")))
+                cboIncidente.EditValue = r("IDINCIDENTES")
+                busEmpleado.Codigo = If(IsDBNull(r("IDPERSONA")), "", CStr(r("IDPERSONA")))
                 txtGrupo.EditValue = r("GRUPO")
                 memDescripcion.EditValue = r("DESCRIPCION_FECHA_EMISION")
                 memHistorial.EditValue = "Emitido: " & CStr(r("FECHA_EMISION")) & " - " & CStr(r("EMPLEADO")) & vbCrLf &

@@ -14,10 +14,11 @@ Public Class BandejaColas_BL
                            If(String.IsNullOrEmpty(Trim(Orden)), "", " ORDER BY " & Orden), "@p", Pendientes)
     End Function
 
-    ''' <summary>Pending store sales (tipo '3'), or the pending rows of the queue named, oldest first.</summary>
+    ''' <summary>Pending store sales (tipo '3' of the venta_asincrona queues; guides, orders and entries are tipo '3' too), or the pending
+    ''' rows of the queue named, oldest first.</summary>
     Public Shared Function Listar_Todos_NUEVO(Optional ByVal Queue As String = Nothing) As DataTable
         Return Datos.Tabla("SELECT " & Columnas & " FROM torberio_queue.dbo.QUEUE_MQ a WHERE a.idqueue = '1' AND a.estado = '09' " &
-                           "AND ((CAST(@q AS varchar(150)) IS NULL AND a.tipo = '3') OR a.queue = @q) ORDER BY a.secuencial", "@q", If(String.IsNullOrEmpty(Queue), Nothing, Queue))
+                           "AND ((CAST(@q AS varchar(150)) IS NULL AND a.tipo = '3' AND a.queue LIKE 'venta_asincrona%') OR a.queue = @q) ORDER BY a.secuencial", "@q", If(String.IsNullOrEmpty(Queue), Nothing, Queue))
     End Function
 
     ''' <summary>Names of the online stores' order queues (eco_shopify.*, eco_vtex.*) with downloaded rows still pending.</summary>

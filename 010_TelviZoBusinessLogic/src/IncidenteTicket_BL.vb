@@ -7,7 +7,7 @@ Public Class IncidenteTicket_BL
         "a.fecha_aceptacion_solic AS ""FECHA_ACEPTACION_SOLIC"", a.descripcion_aceptacion_solic AS ""DESCRIPCION_ACEPTACION_SOLIC"", a.fecha_estimada_fin AS ""FECHA_ESTIMADA_FIN"", " &
         "COALESCE(a.fecha_fin_tecnico, '1900-01-01') AS ""FECHA_FIN_TECNICO"", a.descripcion_fin_tecnico AS ""DESCRIPCION_FIN_TECNICO"", a.codigo_estado AS ""ESTADO"", CASE a.codigo_estado WHEN '06' THEN 'EMITIDO' " &
         "WHEN '10' THEN 'ATENDIDO' WHEN '07' THEN 'CONFORME' WHEN '05' THEN 'ANULADO' END AS ""TIPO_ESTADO"", " &
-        "a.idliquidacion, a.idauditoria AS ""IDAUDITORIA"" FROM incidente_ticket a LEFT JOIN empresa emp ON emp.idempresa = a.idempresa " &
+        "a.idliquidacion, a.idincidentes AS ""IDINCIDENTES"", a.idpersona AS ""IDPERSONA"", a.idauditoria AS ""IDAUDITORIA"" FROM incidente_ticket a LEFT JOIN empresa emp ON emp.idempresa = a.idempresa " &
         "LEFT JOIN m_sucursales s ON s.idsucursal = a.idsucursal LEFT JOIN sucursales_ubicacion su ON su.idsucursal = a.idsucursal LEFT JOIN persona p ON p.idpersona = a.idpersona " &
         "LEFT JOIN incidentes i ON i.idincidentes = a.idincidentes " &
         "WHERE CAST(a.fecha_emision AS date) BETWEEN CAST(@fi AS date) AND CAST(@ff AS date)"

@@ -21,10 +21,10 @@ Public Class VentasBI_BL
 
     ''' <summary>The lines between the dates: Filtro is given SQL over the aliases a, g, f, h, x, d, j; IdPersona (not 0) one customer;
     ''' Filtro2 given SQL over the row (T1: departamento, provincia, distrito, zona, TXD ...; FECHA, venta_neta_actual and costo_venta_txd
-    ''' are the day, the net sale and its cost under the names of the B2B pivot).</summary>
+    ''' are the day, the net sale and its cost under the names of the B2B pivot, costo_venta2_q that net cost as DMVentas names it).</summary>
     Friend Shared Function Ventas(Desde As Object, Hasta As Object, Filtro As Object, IdPersona As Integer, Filtro2 As Object) As DataTable
         Return Datos.Tabla("SELECT * FROM (SELECT v.*, CAST(NULL AS varchar(100)) AS departamento, CAST(NULL AS varchar(100)) AS provincia, CAST(NULL AS varchar(100)) AS zona, " &
-                           "v.sucursal AS TXD, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
+                           "v.sucursal AS TXD, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd, v.costo_venta AS costo_venta2_q FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
                            " ORDER BY T1.fecha_documento, T1.idtransaccion, T1.secuencia", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1), "@p", IdPersona)
     End Function
 

@@ -37,4 +37,27 @@ Public Class PantallasHelpDeskTests
         End Using
     End Sub
 
+    ''' <summary>An existing ticket's dialog shows its incident type and the employee who reported it.</summary>
+    <Fact>
+    Public Sub Ticket_existente_muestra_su_tipo_y_su_empleado()
+        Dim ticket = IncidenteTicket_BL.Nuevo(2, 3, "CAJA", "La impresora no responde")
+        Using dialogo As New Man_Incidente_Ticket_Edit With {.Id_Registro = ticket, .Idmodulo = 30, .TBTicket = IncidenteTicket_BL.Listar_IncidenteTicket_POS(Today, Today)}
+            dialogo.Show()
+            Assert.Equal(2, CInt(Ctl(dialogo, "cboIncidente").EditValue))
+            Assert.Equal("3", CStr(Ctl(dialogo, "busEmpleado").Codigo))
+        End Using
+    End Sub
+
+    ''' <summary>Help Desk > Clientes > Editar: the customer's dialog loads with no error and shows its data.</summary>
+    <Fact>
+    Public Sub Cliente_de_help_desk_abre_con_sus_datos()
+        Dim errores = Function() Application.OpenForms.Cast(Of Form).Count(Function(f) f.Text = "Error")
+        Dim antes = errores()
+        Using dialogo As New HD_ClienteEdit With {.Id_Registro = 15}
+            dialogo.Show()
+            Assert.Equal(antes, errores())
+            Assert.Equal("20601234565", CStr(Ctl(dialogo, "txtNroDoc").EditValue))
+        End Using
+    End Sub
+
 End Class

@@ -6,14 +6,28 @@ Public Class ColasYPlantillasTests
     End Sub
 
     ''' <summary>A message as the 008 consumers store it (downloaded: idqueue 1; sent: idqueue 2), pending ('09').</summary>
-    Private Shared Function Mensaje(ByVal IdQueue As String, ByVal Queue As String, ByVal IdOrder As String) As Integer
+    Private Shared Function Mensaje(ByVal IdQueue As String, ByVal Queue As String, ByVal IdOrder As String, Optional ByVal Tipo As String = "1") As Integer
         Using cn As New SqlClient.SqlConnection(General.Conexion())
             cn.Open()
-            Dim cmd As New SqlClient.SqlCommand("INSERT INTO torberio_queue.dbo.QUEUE_MQ (queue, fecha, txt, idqueue, estado, IDECOMMERCE, IDORDER, tipo) VALUES (@q, GETDATE(), '{}', @i, '09', 'T1', @o, '1'); SELECT SCOPE_IDENTITY()", cn)
-            cmd.Parameters.AddWithValue("@q", Queue) : cmd.Parameters.AddWithValue("@i", IdQueue) : cmd.Parameters.AddWithValue("@o", IdOrder)
+            Dim cmd As New SqlClient.SqlCommand("INSERT INTO torberio_queue.dbo.QUEUE_MQ (queue, fecha, txt, idqueue, estado, IDECOMMERCE, IDORDER, tipo) VALUES (@q, GETDATE(), '{}', @i, '09', 'T1', @o, @t); SELECT SCOPE_IDENTITY()", cn)
+            cmd.Parameters.AddWithValue("@t", Tipo) : cmd.Parameters.AddWithValue("@q", Queue) : cmd.Parameters.AddWithValue("@i", IdQueue) : cmd.Parameters.AddWithValue("@o", IdOrder)
             Return CInt(cmd.ExecuteScalar())
         End Using
     End Function
+
+    ''' <summary>The store-sales tray (FrmBandejaVentasTiendas) gets the pending store sales only, not the guides, orders or entries that
+    ''' their consumers also store as tipo '3'.</summary>
+    <Fact>
+    Public Sub Bandeja_de_ventas_de_tiendas_lista_solo_las_ventas()
+        Dim orden = CStr(Now.Ticks)
+        Dim guia = Mensaje("1", "guias_slx", orden, "3")
+        Dim venta = Mensaje("1", "venta_asincrona_slx", orden & "0", "3")
+        Dim pendientes = BandejaColas_BL.Listar_Todos_NUEVO()
+        Assert.Empty(pendientes.Select("secuencial = " & guia))
+        Assert.Single(pendientes.Select("secuencial = " & venta))
+        BandejaColas_BL.Actualizar(guia, "42", "1")
+        BandejaColas_BL.Actualizar(venta, "42", "1")
+    End Sub
 
     <Fact>
     Public Sub Bandeja_lista_procesa_y_reenvia()

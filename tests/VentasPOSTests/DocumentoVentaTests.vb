@@ -34,6 +34,15 @@ Public Class DocumentoVentaTests
         Assert.Equal(1, Documento_Transaccion_BL.traerTiposNC(Today, Today, "1=1").Select("idtransaccion=" & id).Length)
     End Sub
 
+    ''' <summary>The sales data mart (DMVentas) gives a line's net cost as "Costo Venta Neta" (costo_venta2_q).</summary>
+    <Fact>
+    Public Sub Venta_da_su_costo_neto_al_analisis_de_ventas()
+        Dim BE = Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118))
+        BE.Detalles(0).Costo_Unitario = 40
+        Dim id = DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+        Assert.Equal(40D, CDec(VentasBI_BL.DMVentas(Today, Today, Nothing, 0, Nothing).Select("idtransaccion=" & id)(0)("costo_venta2_q")))
+    End Sub
+
     <Fact>
     Public Sub Documento_sin_serie_no_se_graba()
         Dim BE = Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10))
