@@ -1,4 +1,4 @@
-Imports System.Reflection
+﻿Imports System.Reflection
 Imports System.Windows.Forms
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid.Views.Grid
@@ -194,6 +194,30 @@ Public Class PantallasDevExpressTests
             Application.DoEvents()
             Assert.IsType(Of DataTable)(DirectCast(Ctl(pantalla, "GridControl1"), DevExpress.XtraGrid.GridControl).DataSource)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaFaseNuevaSeGrabaConElResponsableDeSuFilaNueva()
+        Dim nombre = "FASE DX " & (Now.Ticks Mod 1000000000)
+        Dim responsable = CInt(Ejecutar("SELECT MAX(idresponsable) FROM fase_responsable")), fase = Ejecutar("SELECT idfase FROM fase_responsable WHERE idresponsable = @r", "@r", responsable)
+        Try
+            Using pantalla As New Man_fase_Edit
+                pantalla.Id_Registro = 0
+                pantalla.Show()
+                Ctl(pantalla, "txtDesc").EditValue = nombre
+                Ctl(pantalla, "TxtOrden").EditValue = 9
+                Dim filas = Tabla(Ctl(pantalla, "GridControl1"))
+                filas.Rows(0).Cells(0).Value = responsable.ToString()   ' the responsable chosen in the new-item row
+                Application.DoEvents()
+                filas.CurrentCell = filas.Rows(filas.RowCount - 1).Cells(0)   ' the user moves on: the row is posted
+                Application.DoEvents()
+                pantalla.Grabar()
+            End Using
+            Assert.Equal(nombre, Ejecutar("SELECT f.fase FROM fase f JOIN fase_responsable r ON r.idfase = f.idfase WHERE r.idresponsable = @r", "@r", responsable))
+        Finally
+            Ejecutar("UPDATE fase_responsable SET idfase = @f WHERE idresponsable = @r", "@f", fase, "@r", responsable)
+            Ejecutar("DELETE FROM fase WHERE fase = @n", "@n", nombre)
+        End Try
     End Sub
 
 End Class

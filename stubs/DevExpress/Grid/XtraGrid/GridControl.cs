@@ -51,6 +51,7 @@ namespace DevExpress.XtraGrid
             Controls.Add(Display.Footer);
             Controls.Add(Display.EditorHost);
             Display.EditorHost.BringToFront();
+            Leave += (s, e) => (mainView as ColumnView)?.CommitRow();
         }
 
         public GridControlNavigator EmbeddedNavigator { get; } = new GridControlNavigator();
@@ -270,6 +271,13 @@ namespace DevExpress.XtraGrid
             if (later && Table.IsHandleCreated) Table.BeginInvoke(add); else add();
         }
 
+        /// <summary>The user moved off the edited row: it is posted once the table's own event is over, then the row moved to is focused.</summary>
+        internal void CommitLater(ColumnView v, int rowHandle)
+        {
+            Action commit = () => { if (v != view) return; v.CommitRow(); if (rowHandle >= 0) v.FocusedRowHandle = rowHandle; };
+            if (Table.IsHandleCreated) Table.BeginInvoke(commit); else commit();
+        }
+
         static bool IsCheck(ColumnView v, GridColumn c) => (Nullable.GetUnderlyingType(v.GetColumnType(c)) ?? v.GetColumnType(c)) == typeof(bool);
 
         internal void FocusRow(ColumnView v, int rowHandle)
@@ -359,9 +367,10 @@ namespace DevExpress.XtraGrid
             if (commit && !Equals(ed.EditValue, view.GetRowCellValue(editorRow, editorColumn))) Edit(editorRow, editorColumn, ed.EditValue, later);
             EditorHost.Visible = false;
             EditorHost.Controls.Remove(ed);
+            bool focused = ed.ContainsFocus;
             ed.Dispose();
             InvalidateRow(editorRow);
-            Table.Focus();
+            if (focused) Table.Focus();
         }
 
         internal void BestFit(GridColumn c)

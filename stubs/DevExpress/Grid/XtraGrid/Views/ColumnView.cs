@@ -177,6 +177,7 @@ namespace DevExpress.XtraGrid.Views.Base
             unbound.Clear();
             selected.Clear();
             pendingNew = null;
+            rowEdited = false;
             if (Columns.Count == 0 && properties != null && list != null) PopulateColumns();
             int prev = focusedRowHandle;
             Rebuild();
@@ -437,11 +438,20 @@ namespace DevExpress.XtraGrid.Views.Base
             GridControl?.Display.ShowError(rowHandle, "");
             value = ve.Value;
             CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(rowHandle, column, value));
-            try { SetRowCellValue(rowHandle, column, value); }
+            try { SetRowCellValue(rowHandle, column, value); rowEdited = true; }
             catch (Exception e) when (e is ArgumentException || e is FormatException || e is InvalidCastException || e is DataException)
             {
                 GridControl?.Display.ShowError(rowHandle, e.Message);
             }
+        }
+
+        bool rowEdited;
+
+        /// <summary>The user left the edited row (another row, or a control outside the grid): it is posted, as UpdateCurrentRow.</summary>
+        internal void CommitRow()
+        {
+            CloseEditor();
+            if (pendingNew != null || rowEdited) UpdateCurrentRow();
         }
 
         internal bool CanEdit(GridColumn c)
@@ -482,6 +492,7 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             if (rowHandle >= handles.Count) rowHandle = GridControl.NewItemRowHandle;
             if (rowHandle == focusedRowHandle) return;
+            if (pendingNew != null || rowEdited) { GridControl?.Display.CommitLater(this, rowHandle); return; }
             int prev = focusedRowHandle;
             focusedRowHandle = rowHandle;
             OnFocusedRowChanged(prev);
@@ -610,6 +621,7 @@ namespace DevExpress.XtraGrid.Views.Base
             finally { lockRefresh--; }
             bool wasNew = pendingNew != null;
             pendingNew = null;
+            rowEdited = false;
             RefreshData();
             int h = GetRowHandle(list?.IndexOf(row) ?? -1);
             RowUpdated?.Invoke(this, new RowObjectEventArgs(h, row));
@@ -621,6 +633,7 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             if (pendingNew is IEditableObject eo) { lockRefresh++; try { eo.CancelEdit(); } finally { lockRefresh--; } }
             pendingNew = null;
+            rowEdited = false;
             RefreshData();
         }
 
