@@ -89,7 +89,7 @@ Public Class AnalisisDistribucion
                     If xcont >= 2 Then
                         codigos_product = codigos_product.Substring(0, codigos_product.Length)
                         ' These two lists run in parallel, so index cc pairs a product with its
-                        ' order. The trailing comma leaves an empty last item.
+                        ' order. The trailing comma leaves an empty last item, so the order is compared as text.
                         Dim codigos_prod2 As String() = codigos_product.Split(",")
                         Dim iddis2 As String() = iddistr.Split(",")
 
@@ -97,7 +97,7 @@ Public Class AnalisisDistribucion
 
                         For cc = 0 To codigos_prod2.Count - 1
                             If codigos_prod2(cc) = DRPRISALIDA.Item("codigo_producto") And
-                                iddis2(cc) = DRPRISALIDA.Item("iddistribucion") Then
+                                iddis2(cc) = CStr(DRPRISALIDA.Item("iddistribucion")) Then
                                 ya = True
                             End If
                         Next

@@ -483,14 +483,14 @@ Public Class Kardex_BL
     Public Shared Function analisisLiquidacionPorOD(ByVal IdOrden As Object, ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT a.* FROM (SELECT k.iddistribucion, e.estado AS estado_od, CAST(k.fecha AS date) AS fecha, k.fecha AS fecha_emision, dc.documento AS tipo_documento, " &
             "CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS numero_documento, v.vendedor, COALESCE(k.nombre, pe.persona) AS persona, " &
-            "k.usuario_creador, CASE WHEN k.tipo_movimiento = 'S' THEN '1. SALIDA' ELSE '2. INGRESO' END AS tipo_movimiento, d.codigo_producto, p.producto, p.codigo_barras, " &
-            "p.codigo_unimed, u.unidad_medida, p.codigo_categoria AS idcategoria, p.categoria, p.linea, p.sublinea, SUM(d.cantidad) AS cantidad, SUM(d.cantidad) AS cajas, " &
+            "k.usuario_creador, CASE WHEN k.tipo_movimiento = 'S' THEN '1. SALIDA' ELSE '2. INGRESO' END AS tipo_movimiento, d.codigo_producto, p.producto, p.producto2, p.codigo_barras, " &
+            "p.codigo_unimed, u.unidad_medida, p.codigo_categoria AS idcategoria, p.categoria, p.categoria AS categoria2, p.linea, p.sublinea, SUM(d.cantidad) AS cantidad, SUM(d.cantidad) AS cajas, " &
             "CAST(0 AS numeric(18,4)) AS botellas, CAST(0 AS numeric(18,4)) AS saldo_cajas, CAST(0 AS numeric(18,4)) AS saldo_botellas FROM kardex k " &
             "JOIN detalle_kardex d ON d.idkardex = k.idkardex JOIN orden_distribucion o ON o.iddistribucion = k.iddistribucion LEFT JOIN estado e ON e.codigo_estado = o.codigo_estado " &
             "LEFT JOIN vendedor v ON v.codigo_vendedor = o.idvendedor LEFT JOIN persona pe ON pe.idpersona = k.idpersona LEFT JOIN documento dc ON dc.codigo_documento = k.codigo_documento " &
             "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto LEFT JOIN unidad_medida u ON u.codigo_unimed = p.codigo_unimed WHERE k.codigo_estado <> '05' " &
             "AND (@o = 0 OR k.iddistribucion = @o) GROUP BY k.idkardex, k.iddistribucion, e.estado, k.fecha, dc.documento, k.numero_serie, k.numero_documento, v.vendedor, k.nombre, " &
-            "pe.persona, k.usuario_creador, k.tipo_movimiento, d.codigo_producto, p.producto, p.codigo_barras, p.codigo_unimed, u.unidad_medida, p.codigo_categoria, p.categoria, " &
+            "pe.persona, k.usuario_creador, k.tipo_movimiento, d.codigo_producto, p.producto, p.producto2, p.codigo_barras, p.codigo_unimed, u.unidad_medida, p.codigo_categoria, p.categoria, " &
             "p.linea, p.sublinea) a WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY a.iddistribucion, a.tipo_movimiento, a.producto", "@o", Id(IdOrden))
     End Function
 

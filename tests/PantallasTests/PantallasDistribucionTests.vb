@@ -1,0 +1,66 @@
+Imports TelviZo.BusinessLogic
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+
+''' <summary>Point of sale and distribution: goods in through Ingreso de Mercadería (a product picked becomes a line and Generar
+''' Guía saves it), and the analyses of distribution (100) and liquidation (101) over the guides of an order.</summary>
+Public Class PantallasDistribucionTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    <Fact>
+    Public Sub Ingreso_de_mercaderia_agrega_el_producto_y_graba_la_guia()
+        Dim glosa = "INGRESO " & Now.Ticks
+        Dim responder As EventHandler = Sub(s, e)
+                                            For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                                f.Aceptar(True)
+                                            Next
+                                        End Sub
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, responder
+            t.Start()
+            Using pantalla As New IngresoProductos
+                pantalla.Show()
+                Ctl(pantalla, "busGeneral").Codigo = "1000100001"
+                Ctl(pantalla, "busGeneral").Codigo = "1000100001"
+                Ctl(pantalla, "busMovimiento").Codigo = "1"
+                Ctl(pantalla, "txtComentario").EditValue = glosa
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+        End Using
+        Assert.Equal(2D, CDec(Ejecutar("SELECT d.cantidad FROM guia_almacen g JOIN guia_almacen_detalle d ON d.codigo_guia_almacen = g.codigo_guia_almacen " &
+                                       "WHERE g.glosa = @g AND g.tipo_mov_i_s = 'I' AND d.codigo_producto = '1000100001'", "@g", glosa)))
+    End Sub
+
+    <Fact>
+    Public Sub Analisis_de_distribucion_lista_las_guias_de_las_ordenes()
+        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA ANALISIS"})
+        OrdenDistribucion_BL.activarOD(od)
+        Dim idk = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 2, .IdMovimiento = 2, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .IdPersona = 15,
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Cantidad = 4}})}, Nothing, Nothing, Nothing, Nothing)
+        OrdenDistribucion_BL.actualizaKardexConNuevaOD(0, od, idk, "N")
+        Using pantalla As New AnalisisDistribucion
+            pantalla.Show()
+            pantalla.hilo_inicio()
+            Dim campo = Function(n As String) GetType(AnalisisDistribucion).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(pantalla)
+            Assert.Equal("", campo("msje_error"))
+            Dim filas = DirectCast(campo("TB"), DataTable).Select("iddistribucion = " & od)
+            Assert.Equal({"1. SALIDA", "3. CONSOLIDADO"}, filas.Select(Function(r) CStr(r("tipo_movimiento"))).OrderBy(Function(x) x))
+            Assert.Equal(4D, CDec(filas.First(Function(r) CStr(r("tipo_movimiento")) = "1. SALIDA")("cantidad")))
+        End Using
+        ' Análisis de Liquidación (101) takes the seller's order in state 06 from its picker.
+        Using pantalla As New AnalisisLiquidacion
+            pantalla.Show()
+            Ctl(pantalla, "cboVendedores").Codigo = "3"
+            Ctl(pantalla, "cboOrdenDistribucion").Codigo = CStr(od)
+            pantalla.hilo_inicio()
+            Dim campo = Function(n As String) GetType(AnalisisLiquidacion).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(pantalla)
+            Assert.Equal("", campo("msje_error"))
+            Assert.Equal(4D, CDec(DirectCast(campo("TB"), DataTable).Select("tipo_movimiento = '3. CONSOLIDADO'").Single()("cantidad")))
+        End Using
+    End Sub
+
+End Class
