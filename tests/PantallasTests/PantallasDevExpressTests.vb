@@ -220,4 +220,27 @@ Public Class PantallasDevExpressTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ElRolDePedidoSeEditaSoloEnElDiaDeLaListaBlanca()
+        Dim martes = New Date(2024, 1, 2)   ' a Tuesday, white-listed for week 1
+        Dim id = Ejecutar("INSERT INTO reposicion_lista_blanca (periodo, fecha, semana, glosa) VALUES (2024, @f, 1, 'ROL DX') RETURNING idlista_blanca", "@f", martes)
+        Try
+            Using pantalla As New Transferencias_Parametro
+                pantalla.Show()
+                DirectCast(Ctl(pantalla, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = Ctl(pantalla, "RolPedido")
+                Application.DoEvents()
+                Dim rol = Tabla(Ctl(pantalla, "gcRolPedido"))
+                rol.Refresh()   ' painted: the white-listed day is opened to editing
+                Dim dia = Function(nombre As String) rol.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.HeaderText = nombre).Index
+                rol.CurrentCell = rol.Rows(0).Cells(dia("Martes"))   ' the user clicks week 1's Tuesday
+                Assert.True(rol.BeginEdit(True))
+                rol.CancelEdit()
+                rol.CurrentCell = rol.Rows(0).Cells(dia("Lunes"))
+                Assert.False(rol.BeginEdit(True))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM reposicion_lista_blanca WHERE idlista_blanca = @i", "@i", id)
+        End Try
+    End Sub
+
 End Class

@@ -188,6 +188,7 @@ namespace DevExpress.XtraGrid
             {
                 CloseEditor(true, true);
                 if (sync > 0 || view == null || Table.CurrentCell == null) return;
+                if (Table.CurrentCell.ColumnIndex < columns.Count) view.SetFocusedColumnFromDisplay(columns[Table.CurrentCell.ColumnIndex]);
                 view.SetFocusFromDisplay(Table.CurrentCell.RowIndex);
             };
             Table.SelectionChanged += (s, e) =>

@@ -498,6 +498,9 @@ namespace DevExpress.XtraGrid.Views.Base
             OnFocusedRowChanged(prev);
         }
 
+        /// <summary>The user put the table's current cell in a column.</summary>
+        internal void SetFocusedColumnFromDisplay(GridColumn c) => focusedColumn = c;
+
         void OnFocusedRowChanged(int prev) => FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, focusedRowHandle));
 
         public GridColumn FocusedColumn
