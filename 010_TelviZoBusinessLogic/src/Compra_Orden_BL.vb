@@ -34,6 +34,7 @@ Public Class Compra_Orden_BL
         "b.idalmacen, b.fecha_entrega, b.centro_costo, b.partida, b.cuenta, b.idmaquinaria, b.idproyecto, " &
         "(SELECT SUM(z.cantidad_solicitada) FROM compras_orden_detalle_distribucion z WHERE z.idorden = b.idorden AND z.codigo_producto = b.codigo_producto) AS cantidad_distribuida, " &
         "sd.cantidad_solicitada, sd.cantidad_atendida AS cantidad_atendida_solicitud, sc.idauditoria AS idauditoria_solicitud, al.abreviado, pr.codigo_barras, " &
+        "(SELECT MAX(u.abreviado) FROM unidad_medida u WHERE u.codigo_unimed = b.codigo_unimed) AS abreviadoUM, " &
         "pr.categoria, pr.linea, pr.precio AS pvp, (SELECT MIN(c.codigo_compra) FROM producto_compra c WHERE c.codigo_producto = b.codigo_producto) AS codigo_compra, " &
         "(SELECT MAX(pa.descripcion) FROM partida pa WHERE pa.partida = b.partida) AS nombre_partida, CAST(NULL AS varchar(250)) AS titulo_uso, 0 AS idauditoria_proforma, " &
         "CAST(0 AS numeric(18,4)) AS cantidad_proforma, CAST(0 AS numeric(18,4)) AS cantidad_atendida_proforma, CAST(0 AS numeric(18,4)) AS cantidad_oc_solicitada, " &
@@ -50,9 +51,14 @@ Public Class Compra_Orden_BL
                            "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
-    ''' <summary>The same list without the orders already in the import's table of purchases (column idorden).</summary>
+    ''' <summary>The same list without the orders already in the import's table of purchases (column idorden); documento is the
+    ''' order's number, as the import screen reads it (ImportacionesEdit.ClickOrden).</summary>
     Public Shared Function Listar_Todos_Cabecera_Impo(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String, ByVal Compras As DataTable) As DataTable
         Dim dt = Listar_Todos_Cabecera(FechaIni, FechaFin, Filtro)
+        For Each r As DataRow In dt.Rows
+            r("documento") = CStr(r("numero_orden"))
+        Next
+        dt.AcceptChanges()
         If Compras IsNot Nothing AndAlso Compras.Columns.Contains("idorden") Then
             For Each r As DataRow In dt.Select()
                 If Compras.Select("idorden = " & CInt(r("idorden"))).Length > 0 Then r.Delete()

@@ -58,14 +58,18 @@ Public Class Compra_Solicitud_BL
         Return Datos.Tabla(Detalle & " WHERE a.flag_aprobado = 'S' AND a.codigo_estado <> '05' AND b.codigo_estado <> '05' ORDER BY a.idsolicitud, b.codigo_producto")
     End Function
 
-    ''' <summary>Request lines of the product (empty: every product) made between the dates; Resumen: one row per request.</summary>
+    ''' <summary>Request lines of the product (empty: every product) made between the dates, with the request's document, project
+    ''' and note; Resumen: each line with the orders it went into (number, the order's and the request's quantity).</summary>
     Public Shared Function traerSolicitudesPorCodigo(ByVal FechaIni As Date, ByVal FechaFin As Date, ByVal Codigo_Producto As Object, ByVal Resumen As Object) As DataTable
-        Dim sql = Detalle & " WHERE a.fecha_solicitud >= @ini AND a.fecha_solicitud < @fin AND a.codigo_estado <> '05' AND (@p = '' OR b.codigo_producto = @p)"
+        Dim sql = "SELECT d.*, 'SC-' || CAST(d.numero_solicitud AS varchar(10)) AS documento, py.proyecto, s.observacion AS obs FROM (" & Detalle &
+                  " WHERE a.fecha_solicitud >= @ini AND a.fecha_solicitud < @fin AND a.codigo_estado <> '05' AND (@p = '' OR b.codigo_producto = @p)) d " &
+                  "JOIN compras_solicitud_cabecera s ON s.idsolicitud = d.idsolicitud LEFT JOIN proyecto py ON py.idproyecto = d.idproyecto"
         If CBool(If(Resumen, False)) Then
-            sql = "SELECT d.idsolicitud, d.numero_solicitud, d.fecha_solicitud, d.area_trabajo, d.titulo_uso, d.user_creacion, SUM(d.cantidad_solicitada) AS cantidad_solicitada, " &
-                  "SUM(d.cantidad_atendida) AS cantidad_atendida FROM (" & sql & ") d GROUP BY d.idsolicitud, d.numero_solicitud, d.fecha_solicitud, d.area_trabajo, d.titulo_uso, d.user_creacion"
+            sql = "SELECT r.*, oc.numero_orden, oc.cantidad AS cantidad_oc, r.cantidad_solicitada AS cantidad_sc FROM (" & sql & ") r LEFT JOIN (SELECT x.idsolicitud, " &
+                  "x.codigo_producto, x.cantidad, o.numero_orden FROM compras_orden_detalle x JOIN compras_orden_cabecera o ON o.idorden = x.idorden WHERE o.codigo_estado <> '05') oc " &
+                  "ON oc.idsolicitud = r.idsolicitud AND oc.codigo_producto = r.codigo_producto"
         End If
-        Return Datos.Tabla(sql & " ORDER BY 1", "@ini", FechaIni.Date, "@fin", FechaFin.Date.AddDays(1), "@p", CStr(If(Codigo_Producto, "")))
+        Return Datos.Tabla(sql & " ORDER BY 1, 2", "@ini", FechaIni.Date, "@fin", FechaFin.Date.AddDays(1), "@p", CStr(If(Codigo_Producto, "")))
     End Function
 
     Public Shared Function Listar_Todos_Detalles_Distribuciones(ByVal IdSolicitud As Object, ByVal Filtro As String) As DataTable

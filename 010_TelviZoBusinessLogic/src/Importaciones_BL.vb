@@ -50,7 +50,7 @@ Public Class Importaciones_BL
 
     ''' <summary>The orders of the import with their amounts and what was received of them (id 0: the empty table to fill).</summary>
     Public Function traerCompras(ByVal IdImportacion As Object) As DataTable
-        Return Datos.Tabla("SELECT c.idimportacion, c.idorden, o.fecha_emision, o.persona, o.importe_soles, o.importe_dolares, o.moneda, o.documento, o.tipo_documento, o.codigo_moneda, " &
+        Return Datos.Tabla("SELECT c.idimportacion, c.idorden, o.fecha_emision, o.idpersona, o.persona, o.importe_soles, o.importe_dolares, o.moneda, CAST(o.numero_orden AS varchar(10)) AS documento, o.tipo_documento, o.codigo_moneda, " &
                            "o.flag_complementaria, o.NroOrdenOrigen, c.porcentaje, c.total_soles_recepcionado, c.total_dolares_recepcionado, c.unidad_solicitada, c.unidad_recepcionada, c.tipo_cambio, " &
                            "c.tipo_cambio_dolares, c.tipo_cambio_sistema, c.factura_comercial, c.fecha_factura_comercial FROM importaciones_compras c JOIN (" & Compra_Orden_BL.Lista & ") o " &
                            "ON o.idorden = c.idorden WHERE c.idimportacion = @id ORDER BY c.idorden", "@id", FilasCompras.Id(IdImportacion))

@@ -18,7 +18,7 @@ Public Class ImportacionTests
         d("idorden") = orden : d("codigo_producto") = "X1" : d("cantidad") = 10 : d("valor_fob") = 100 : d("total_valorizado") = 130
         TBDet.Rows.Add(d)
         Dim g = TBGastos.NewRow()
-        g("idimportacion_concepto") = 1 : g("importe_total_mn") = 30 : g("codigo_estado") = "01"
+        g("idimportacion_concepto") = 1 : g("importe_total_mn") = 30 : g("codigo_estado") = "01" : g("flag_automatico") = "S"
         TBGastos.Rows.Add(g)
         Dim BE As New Importaciones_BE With {.glosa = "IMPORTACION PRUEBA", .codigo_moneda = "02", .fecha_Embarque = Today}
         BL.nuevo(BE, TBCompras, TBDet, TBGastos, TBGastos)
@@ -28,6 +28,7 @@ Public Class ImportacionTests
         Assert.Equal(orden, CInt(BL.traerCompras(BE.Idimportacion).Rows(0)("idorden")))
         Assert.Equal(130D, CDec(BL.traerDetalles(BE.Idimportacion).Rows(0)("total_valorizado")))
         Assert.Equal("FLETE", BL.traerDetalleGastos(BE.Idimportacion).Rows(0)("concepto"))
+        Assert.Equal("S", BL.traerDetalleGastos(BE.Idimportacion).Rows(0)("flag_automatico"))
         Assert.Empty(Compra_Orden_BL.Listar_Todos_Cabecera_Impo(Nothing, Nothing, "a.local_exterior='E'", BL.traerCompras(BE.Idimportacion)).Select("idorden=" & orden))
 
         Assert.True(BL.cambiarEstado(BE.Idimportacion, fila("idauditoria"), "15", "CAMBIO AL ESTADO CERRADO"))
@@ -39,6 +40,8 @@ Public Class ImportacionTests
     Public Sub Packing_list_guarda_ordenes_lineas_y_bultos()
         Dim orden = OrdenTests.Orden(0, "P" & Now.Ticks, "E")
         Dim BL As New PackingList_BL
+        ' Agregar OC takes the order's lines with their unit's abbreviation (PackingListEdit.cmdAgregarOC_Click).
+        Assert.Equal("UND", Compra_Orden_BL.Listar_Todos_Detalles(orden).Rows(0)("abreviadoUM"))
         Dim TBOC = BL.traerComprasPackingOrden(0), TBDet = BL.traerComprasPackingDetalle(0), TBBultos = BL.traerComprasPackingBultos(0)
         Dim o = TBOC.NewRow()
         o("idorden") = orden

@@ -36,4 +36,18 @@ Public Class SolicitudTests
         Assert.Empty(Compra_Solicitud_BL.aprobacionesPedientesPorUsuario("ADMIN").Select("idsolicitud=" & id))
     End Sub
 
+    ''' <summary>Seguimiento de SC: each request line shows its document; Ver Resumen gives the line with the order it went into.</summary>
+    <Fact>
+    Public Sub Seguimiento_muestra_documento_y_orden_de_cada_linea()
+        Dim producto = "P" & Now.Ticks
+        Dim sc = Registrar(producto)
+        Dim oc = OrdenTests.Orden(sc, producto)
+        Dim linea = Compra_Solicitud_BL.traerSolicitudesPorCodigo(Today, Today, producto, False).Select("idsolicitud=" & sc).Single()
+        Assert.Equal("SC-" & Compra_Solicitud_BL.Obtener_Cabecera(sc).Numero_Solicitud, linea("documento"))
+        Dim resumen = Compra_Solicitud_BL.traerSolicitudesPorCodigo(Today, Today, producto, True).Select("idsolicitud=" & sc).Single()
+        Assert.Equal(Compra_Orden_BL.Obtener_Cabecera(oc).Numero_Orden, CInt(resumen("numero_orden")))
+        Assert.Equal(10D, CDec(resumen("cantidad_oc")))
+        Assert.Equal(producto, resumen("codigo_producto"))
+    End Sub
+
 End Class

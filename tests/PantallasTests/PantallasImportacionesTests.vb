@@ -33,6 +33,9 @@ Public Class PantallasImportacionesTests
                 Ctl(pantalla, "txtGlosa").EditValue = glosa
                 AddHandler Application.Idle, elegir
                 Ctl(pantalla, "btnAgregarOrden").PerformClick()
+                ' Clicking the order's row gives its number to the invoice fields (ClickOrden reads it as a number).
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(pantalla, "gcOrden"), {EventArgs.Empty})
+                Assert.Equal("97032", CStr(Ctl(pantalla, "txtNroOrden").EditValue))
                 Dim linea = DirectCast(Ctl(pantalla, "gcProductos").DataSource, DataTable).Rows(0)
                 Assert.Equal(3.5D, CDec(linea("tipo_cambio")))
                 Ctl(pantalla, "btnGuardar").PerformClick()
