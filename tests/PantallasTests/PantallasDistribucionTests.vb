@@ -11,9 +11,15 @@ Public Class PantallasDistribucionTests
         Entorno.Iniciar()
     End Sub
 
-    <Fact>
-    Public Sub Ingreso_de_mercaderia_agrega_el_producto_y_graba_la_guia()
-        Dim glosa = "INGRESO " & Now.Ticks
+    ''' <summary>The POS warehouse's balance of the product (almacen_saldo).</summary>
+    Private Shared Function Saldo(ByVal Producto As String) As Decimal
+        Return CDec(If(Ejecutar("SELECT saldo FROM almacen_saldo WHERE idalmacen = 1 AND codigo_producto = @p", "@p", Producto), 0D))
+    End Function
+
+    ''' <summary>Opens the POS guide screen, picks the product in busGeneral as many times as given and the movement, and generates the guide
+    ''' (its confirmation answered Sí); the guide's glosa.</summary>
+    Private Shared Function Guia(ByVal pantalla As Form, ByVal Producto As String, ByVal Veces As Integer, ByVal Movimiento As String) As String
+        Dim glosa = pantalla.Name & " " & Now.Ticks
         Dim responder As EventHandler = Sub(s, e)
                                             For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
                                                 f.Aceptar(True)
@@ -22,17 +28,37 @@ Public Class PantallasDistribucionTests
         Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick, responder
             t.Start()
-            Using pantalla As New IngresoProductos
+            Using pantalla
                 pantalla.Show()
-                Ctl(pantalla, "busGeneral").Codigo = "1000100001"
-                Ctl(pantalla, "busGeneral").Codigo = "1000100001"
-                Ctl(pantalla, "busMovimiento").Codigo = "1"
+                For i = 1 To Veces
+                    Ctl(pantalla, "busGeneral").Codigo = Producto
+                Next
+                Ctl(pantalla, "busMovimiento").Codigo = Movimiento
                 Ctl(pantalla, "txtComentario").EditValue = glosa
                 Ctl(pantalla, "btnGrabar").PerformClick()
             End Using
         End Using
+        Return glosa
+    End Function
+
+    <Fact>
+    Public Sub Ingreso_de_mercaderia_agrega_el_producto_y_sube_el_stock()
+        Dim antes = Saldo("1000100002")
+        Dim glosa = Guia(New IngresoProductos, "1000100002", 2, "1")
         Assert.Equal(2D, CDec(Ejecutar("SELECT d.cantidad FROM guia_almacen g JOIN guia_almacen_detalle d ON d.codigo_guia_almacen = g.codigo_guia_almacen " &
-                                       "WHERE g.glosa = @g AND g.tipo_mov_i_s = 'I' AND d.codigo_producto = '1000100001'", "@g", glosa)))
+                                       "WHERE g.glosa = @g AND g.tipo_mov_i_s = 'I' AND d.codigo_producto = '1000100002'", "@g", glosa)))
+        Assert.Equal(antes + 2D, Saldo("1000100002"))
+    End Sub
+
+    <Fact>
+    Public Sub Salida_de_mercaderia_agrega_el_producto_y_baja_el_stock_de_su_almacen()
+        ' The exit checks the stock that the warehouse's kardex gives (Varios_BL.ObenerStock): a goods entry of Partes brings it.
+        Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 1, .Codigo_Documento = "PI", .Fecha = Now, .Codigo_Moneda = "01",
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Cantidad = 1}})}, Nothing, Nothing, Nothing, Nothing)
+        Dim antes = Saldo("1000100002")
+        Dim glosa = Guia(New SalidaProductos, "1000100002", 1, "6")
+        Assert.Equal("1", Ejecutar("SELECT codigo_almacen FROM guia_almacen WHERE glosa = @g AND tipo_mov_i_s = 'S'", "@g", glosa))
+        Assert.Equal(antes - 1D, Saldo("1000100002"))
     End Sub
 
     <Fact>
