@@ -33,6 +33,8 @@ Public Class PantallasConveniosTests
             principal.Show()
             Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = formulario))
             Assert.Equal(antes, errores())
+            ' The campaigns a payment with points, vouchers or the preferential discount records its discount under.
+            Assert.Single(CType(Ctl(pantalla, "TBPromociones"), DataTable).Select("flag_puntos = 'S'"))
             Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
             Ctl(pantalla, "cbConvenios").EditValue = 1
             Application.DoEvents()
