@@ -1,4 +1,4 @@
-Imports System.Reflection
+﻿Imports System.Reflection
 Imports System.Windows.Forms
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid.Views.Grid
@@ -145,6 +145,79 @@ Public Class PantallasDevExpressTests
             Dim fila = Enumerable.Range(0, vista.RowCount).Single(Function(i) CStr(vista.GetRowCellValue(i, "horario")) = "OFICINA 09:00-18:00")
             Assert.Equal(New Date(1900, 1, 1, 9, 0, 0).ToString("hh:mm tt"), vista.GetRowCellDisplayText(fila, "luning"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnDocumentoSeGrabaAlHaberElegidoEnSuGrupo()
+        Dim nombre = "DOC DX " & (Now.Ticks Mod 1000000000)
+        Try
+            Using pantalla As New Man_Documento_Edit
+                pantalla.Id_Registro = ""
+                pantalla.Show()
+                Application.DoEvents()
+                Ctl(pantalla, "txtDesc").EditValue = nombre
+                Ctl(pantalla, "txtAbrev").EditValue = "DXH"
+                Dim grupo As Control = Ctl(pantalla, "rgDH")
+                Dim caja = grupo.Controls(0)
+                Dim haber = caja.Controls.OfType(Of RadioButton)().Single(Function(r) r.Text = "Haber")
+                Assert.True(caja.ClientRectangle.Contains(haber.Bounds.Location) AndAlso haber.Right <= caja.ClientSize.Width)   ' in sight, so it can be clicked
+                haber.PerformClick()
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Assert.Equal("H", Ejecutar("SELECT dh FROM documento WHERE documento = @d", "@d", nombre))
+        Finally
+            Ejecutar("DELETE FROM documento WHERE documento = @d", "@d", nombre)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OrdenesDeProduccionMuestraSuListaDeOrdenes()
+        Using pantalla As New ProductosProceso
+            pantalla.Show()
+            Application.DoEvents()
+            ' the designer collapses its split without naming a panel to collapse: both stay
+            Assert.True(DirectCast(Ctl(pantalla, "gcPrincipal"), Control).Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StockALaFechaListaSinLineaElegida()
+        Using pantalla As New StockFecha
+            pantalla.Show()
+            Application.DoEvents()
+            DirectCast(Ctl(pantalla, "cbAlmacen"), DevExpress.XtraEditors.CheckedComboBoxEdit).SetEditValue("1")
+            pantalla.CargarDatos()   ' no line or brand ticked
+            Dim trabajo = DirectCast(Ctl(pantalla, "BackgroundWorker1"), System.ComponentModel.BackgroundWorker), limite = Now.AddSeconds(60)
+            Do While trabajo.IsBusy AndAlso Now < limite
+                Application.DoEvents()
+            Loop
+            Application.DoEvents()
+            Assert.IsType(Of DataTable)(DirectCast(Ctl(pantalla, "GridControl1"), DevExpress.XtraGrid.GridControl).DataSource)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaFaseNuevaSeGrabaConElResponsableDeSuFilaNueva()
+        Dim nombre = "FASE DX " & (Now.Ticks Mod 1000000000)
+        Dim responsable = CInt(Ejecutar("SELECT MAX(idresponsable) FROM fase_responsable")), fase = Ejecutar("SELECT idfase FROM fase_responsable WHERE idresponsable = @r", "@r", responsable)
+        Try
+            Using pantalla As New Man_fase_Edit
+                pantalla.Id_Registro = 0
+                pantalla.Show()
+                Ctl(pantalla, "txtDesc").EditValue = nombre
+                Ctl(pantalla, "TxtOrden").EditValue = 9
+                Dim filas = Tabla(Ctl(pantalla, "GridControl1"))
+                filas.Rows(0).Cells(0).Value = responsable.ToString()   ' the responsable chosen in the new-item row
+                Application.DoEvents()
+                filas.CurrentCell = filas.Rows(filas.RowCount - 1).Cells(0)   ' the user moves on: the row is posted
+                Application.DoEvents()
+                pantalla.Grabar()
+            End Using
+            Assert.Equal(nombre, Ejecutar("SELECT f.fase FROM fase f JOIN fase_responsable r ON r.idfase = f.idfase WHERE r.idresponsable = @r", "@r", responsable))
+        Finally
+            Ejecutar("UPDATE fase_responsable SET idfase = @f WHERE idresponsable = @r", "@f", fase, "@r", responsable)
+            Ejecutar("DELETE FROM fase WHERE fase = @n", "@n", nombre)
+        End Try
     End Sub
 
 End Class
