@@ -243,4 +243,16 @@ Public Class PantallasDevExpressTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ImportarReposicionesMuestraSuBarraDeEstadoAbajo()
+        Using pantalla As New ReposicionesImportar2
+            pantalla.Show()
+            Application.DoEvents()
+            ' its status bar names the top side; the group box at (-28, 3) covered it there
+            Dim abajo As Control = Ctl(pantalla, "barDockControlBottom")
+            Assert.Contains(DirectCast(Ctl(pantalla, "btnProcesar"), BarItem).Caption,
+                            abajo.Controls.OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).Select(Function(i) i.Text))
+        End Using
+    End Sub
+
 End Class

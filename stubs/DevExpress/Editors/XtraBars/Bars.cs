@@ -628,11 +628,14 @@ namespace DevExpress.XtraBars
             }
         }
 
+        /// <summary>The status bar lies at the bottom of the form whatever side its DockStyle names.</summary>
+        BarDockStyle SideOf(Bar b) => b == StatusBar && b.DockStyle != BarDockStyle.Standalone ? BarDockStyle.Bottom : b.DockStyle;
+
         /// <summary>Shows in a dock control the bars docked on its side (Standalone bars go on top).</summary>
         internal void BuildDock(BarDockControl dock)
         {
             var side = dock.Side;
-            var bars = Bars.Where(b => b.View == null && (b.DockStyle == side || side == BarDockStyle.Top && (b.DockStyle == BarDockStyle.Standalone || b.DockStyle == BarDockStyle.None)))
+            var bars = Bars.Where(b => b.View == null && (SideOf(b) == side || side == BarDockStyle.Top && (b.DockStyle == BarDockStyle.Standalone || SideOf(b) == BarDockStyle.None)))
                 .OrderByDescending(b => b.DockRow).ToList();
             if (bars.Count == 0) return;
             dock.SuspendLayout();
