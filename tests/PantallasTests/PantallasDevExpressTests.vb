@@ -255,4 +255,21 @@ Public Class PantallasDevExpressTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnTipoDeTarjetaSeGrabaConSuColorComoEntero()
+        Dim nombre = "TARJETA DX " & (Now.Ticks Mod 100000)
+        Try
+            Using pantalla As New TipoTarjetaEdit
+                pantalla.Show()
+                Ctl(pantalla, "txtTarjeta").EditValue = nombre
+                Ctl(pantalla, "txtImporte").EditValue = 5000D
+                Ctl(pantalla, "txtPorcentaje").EditValue = 10D
+                pantalla.guardar()   ' no colour chosen: the designer's Color.Empty
+            End Using
+            Assert.Equal(0, CInt(Ejecutar("SELECT color FROM tarjeta_tipo WHERE nombre = @n", "@n", nombre)))
+        Finally
+            Ejecutar("DELETE FROM tarjeta_tipo WHERE nombre = @n", "@n", nombre)
+        End Try
+    End Sub
+
 End Class

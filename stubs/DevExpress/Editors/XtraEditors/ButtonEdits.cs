@@ -601,11 +601,18 @@ namespace DevExpress.XtraEditors
             Box.Text = c.IsEmpty ? "" : c.IsNamedColor ? c.Name : $"{c.R}, {c.G}, {c.B}";
         }
 
+        /// <summary>With StoreColorAsInteger the value is the colour's ARGB integer, also for a Color the designer gave.</summary>
+        public override object EditValue
+        {
+            get { var v = base.EditValue; return Properties.StoreColorAsInteger && v is Color c ? (object)c.ToArgb() : v; }
+            set => base.EditValue = value;
+        }
+
         public Color Color
         {
             get
             {
-                var v = EditValue;
+                var v = base.EditValue;
                 if (v is Color c) return c;
                 if (v == null || v is DBNull) return Color.Empty;
                 try { return Color.FromArgb(Convert.ToInt32(v)); } catch (Exception) { return Color.Empty; }
