@@ -319,6 +319,13 @@ Public Class MotorPromociones_BL
                            "@dia", Date.Today, "@emp", Id(IdEmpresa), "@suc", Id(IdSucursal))
     End Function
 
+    ''' <summary>The campaigns in force under which a sale records its discounts (the quick sale's TBPromociones, detalle_documento_descuento):
+    ''' idcampania and the kind of discount each takes (flag_vale, flag_puntos, flag_dscto_preferencial).</summary>
+    Public Function TraerCampaniasVigentes() As DataTable
+        Return Datos.Tabla("SELECT idcampania, campania, flag_vale, flag_puntos, flag_dscto_preferencial FROM campania_venta WHERE codigo_estado = '01' " &
+                           "AND @dia BETWEEN fecha_inicio AND fecha_fin ORDER BY idcampania", "@dia", Date.Today)
+    End Function
+
     ''' <summary>The combos of the promotions in force at the branch.</summary>
     Public Function TraerDetalleCombos(ByVal IdEmpresa As Object, ByVal IdSucursal As Object) As DataTable
         Return Datos.Tabla("SELECT m.idmotor AS IDMOTOR, m.descripcion AS DESCRIPCION, c.secuencia AS SECUENCIA, c.codigo_producto1 AS CODIGO_PRODUCTO1, c.codigo_producto2 AS CODIGO_PRODUCTO2, " &
@@ -397,7 +404,7 @@ Public Class MotorPromociones_BL
             "FROM (SELECT c.idtransaccion AS IDTRANSACCION, COALESCE(c.documento, CAST(c.numero_documento AS varchar(20))) AS NUMERO_DOCUMENTO, c.fecha_documento AS FECHA_DOCUMENTO, " &
             "c.fecha_creacion AS FECHA_CREACION, c.importe_subtotal AS IMPORTE_SUBTOTAL, c.importe_impuesto AS IMPORTE_IGV, c.importe_total AS IMPORTE_TOTAL, s.sucursal AS SUCURSAL, " &
             "v.persona AS VENDEDOR, c.nombre AS NOMBRES, c.idsucursal AS IDSUCURSAL FROM cabecera_documento c LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal " &
-            "LEFT JOIN persona v ON v.idpersona = c.idvendedor WHERE c.codigo_estado <> '05' AND EXISTS (SELECT 1 FROM detalle_documento d WHERE d.idtransaccion = c.idtransaccion " &
+            "LEFT JOIN (SELECT codigo_vendedor, vendedor AS persona FROM vendedor) v ON v.codigo_vendedor = c.idvendedor WHERE c.codigo_estado <> '05' AND EXISTS (SELECT 1 FROM detalle_documento d WHERE d.idtransaccion = c.idtransaccion " &
             "AND d.importe_descuento > 0 AND COALESCE(d.idmotor, 0) = 0)) a WHERE 1 = 1" & Datos.Filtro(Cadena_Where) & " ORDER BY a.FECHA_CREACION")
     End Function
 

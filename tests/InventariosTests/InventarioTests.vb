@@ -36,19 +36,34 @@ Public Class InventarioTests
     <Fact>
     Public Sub Ingreso_y_salida_quedan_en_el_stock_y_el_kardex()
         Dim p As String = Nothing, a = Almacen(p)
-        Dim ingreso = Parte(a, True, p, 10, Now.AddMinutes(-1), 5)
+        Dim ingreso = Parte(a, True, p, 10, Now.AddMinutes(-1), 50)
         Dim salida = Parte(a, False, p, 4, Now)
         Assert.Equal(6D, Kardex_BL.buscarStock(p, a))
+        Assert.Equal(6D, Saldo(a, p))
         Assert.Equal("S", Kardex_BL.Obtener_Cabecera(salida).Tipo_movimiento)
         Assert.Equal(1, Kardex_BL.Obtener_Cabecera(ingreso).Numero_Documento)
         Assert.Equal("2", Almacen_BL.Obtener_Numero_Documento("E", a))
         Dim kardex = ConsultasStock_BL.Kardex_Producto(Today, Today, a, p, "01")
         Assert.Equal({10D, 6D}, kardex.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("saldo"))))
+        ' costo_movimiento is the line's total, as the warehouse screens write it: the kardex shows the unit cost and the entry's value.
+        Assert.Equal(5D, CDec(kardex.Rows(0)("Costo")))
+        Assert.Equal(50D, CDec(kardex.Rows(0)("cIngresos")))
         Assert.True(ConsultasStock_BL.Kardex_Producto_Recalculo(p, a, Today, Today))
-        Assert.Equal(5D, CDec(Kardex_BL.Listar_Todos_Detalles(salida, a).Rows(0)("costo_movimiento")))
+        Assert.Equal(20D, CDec(Kardex_BL.Listar_Todos_Detalles(salida, a).Rows(0)("costo_movimiento")))
         Assert.True(Kardex_BL.Anula(salida, 0, "008", a, 0))
         Assert.Equal(10D, Kardex_BL.buscarStock(p, a))
+        Assert.Equal(10D, Saldo(a, p))
     End Sub
+
+    ''' <summary>The running balance (almacen_saldo) that the register and the quick sale read.</summary>
+    Private Shared Function Saldo(IdAlmacen As Integer, Producto As String) As Decimal
+        Using cn As New SqlClient.SqlConnection(General.Conexion()), cmd As New SqlClient.SqlCommand("SELECT saldo FROM almacen_saldo WHERE idalmacen = @a AND codigo_producto = @p", cn)
+            cmd.Parameters.AddWithValue("@a", IdAlmacen)
+            cmd.Parameters.AddWithValue("@p", Producto)
+            cn.Open()
+            Return CDec(cmd.ExecuteScalar())
+        End Using
+    End Function
 
     <Fact>
     Public Sub Stock_por_criterios_y_a_una_fecha()
@@ -57,7 +72,9 @@ Public Class InventarioTests
         Parte(a, False, p, 3, Now)
         Dim alaFecha = ConsultasStock_BL.StockFecha(a, "", "", "", "", p, eTipoBusqueda.Codigo, Today.AddDays(-1), "N", "", False, False)
         Assert.Equal(10D, CDec(alaFecha.Rows(0)("stock_fecha")))
-        Dim hoy = ConsultasStock_BL.Listar_Saldos_Almacen(a, "", Nothing, Nothing, Nothing, p, eTipoBusqueda.Codigo, False, "N", False, False)
+        ' Stock por criterios passes the ticked brands as a list: none ticked ({""}) filters nothing, a brand only its products.
+        Dim hoy = ConsultasStock_BL.Listar_Saldos_Almacen(a, "", Nothing, Nothing, New String() {""}, p, eTipoBusqueda.Codigo, False, "N", False, False)
+        Assert.Empty(ConsultasStock_BL.Listar_Saldos_Almacen(a, "", Nothing, Nothing, New String() {"998", "999"}, p, eTipoBusqueda.Codigo, False, "N", False, False).Rows)
         Assert.Equal(p, hoy.Rows(0)("codigo_producto"))
         Assert.Equal(7D, CDec(hoy.Rows(0)("saldo")))
         Assert.Empty(ConsultasStock_BL.StockFecha(a, "", "", "", "", p, eTipoBusqueda.Codigo, Today.AddDays(-6), "N", "", False, False).Rows)
