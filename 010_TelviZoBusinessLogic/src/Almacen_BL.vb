@@ -3,7 +3,7 @@ Public Class Almacen_BL
 
     Friend Const Columnas As String = "a.idalmacen, a.almacen, a.abreviado, a.codigo_almacen, a.num_ingreso, a.num_salida, a.direccion, a.idempresa, a.idsucursal, " &
         "a.flag_pos, a.flag_bloqueo, a.flag_cero, a.flag_remoto, a.flag_noreportes, a.flag_ajuste, a.flag_nostock, a.flag_surtido, a.flag_transito, a.flag_no_kardex_contable, " &
-        "a.flag_almacen_consignacion, a.flag_consignaciones, a.flag_colas, a.flag_externo, a.flag_corporativo, a.fecha_bloqueo, a.codigo_estado, a.idauditoria"
+        "a.flag_almacen_consignacion, a.flag_consignaciones, a.flag_colas, a.flag_externo, a.flag_corporativo, a.flag_cd, a.fecha_bloqueo, a.codigo_estado, a.idauditoria"
 
     ''' <summary>Active warehouses for a combo (idalmacen, almacen ...); Todos adds a first row 0 TODOS; Condicion is given SQL (alias a);
     ''' IdEmpresa 0 means any company.</summary>
