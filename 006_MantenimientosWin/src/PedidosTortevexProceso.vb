@@ -19,6 +19,7 @@ Public Class PedidosTortevexProceso
 
     Sub importar()
         Dim frm As New PedidosTortevexImportar
+        frm.Tipo_Validador = eImportar_Excel.Tortevex
         frm.ShowDialog()
         ' Only a Tag of 1 loads the imported table. Any other result leaves the current grid as it
         ' was.

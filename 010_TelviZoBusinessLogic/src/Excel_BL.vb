@@ -3,7 +3,7 @@ Imports System.IO.Compression
 Imports System.Xml.Linq
 
 ''' <summary>Reads the spreadsheets that the import screens load (Excel 2007+ .xlsx: a zip of XML parts) into a DataTable:
-''' the first sheet, the first row as column names, every cell as text. The old binary .xls format is not read.</summary>
+''' the first sheet, the first row as column names, every cell as text; the old binary .xls format (the import dialogs' type) through ExcelDataReader.</summary>
 Public Class Excel_BL
 
     Public Shared Function ConsignacionTortevex(ByVal Archivo As Object) As DataTable
@@ -39,8 +39,25 @@ Public Class Excel_BL
 
     Private Shared Function Leer(ByVal Archivo As Object) As DataTable
         Dim ruta = CStr(Archivo)
-        If Path.GetExtension(ruta).ToLower() = ".xls" Then Throw New NotSupportedException("Guarde el archivo como libro de Excel (.xlsx): " & ruta)
         Dim dt As New DataTable
+        If Path.GetExtension(ruta).ToLower() = ".xls" Then
+            Using s = File.OpenRead(ruta), rd = ExcelDataReader.ExcelReaderFactory.CreateBinaryReader(s)
+                While rd.Read()
+                    If dt.Columns.Count = 0 Then
+                        For i = 0 To rd.FieldCount - 1
+                            Titulo(dt, If(rd.GetValue(i), "").ToString(), i)
+                        Next
+                    Else
+                        Dim r = dt.NewRow()
+                        For i = 0 To Math.Min(rd.FieldCount, dt.Columns.Count) - 1
+                            If rd.GetValue(i) IsNot Nothing Then r(i) = rd.GetValue(i).ToString()
+                        Next
+                        dt.Rows.Add(r)
+                    End If
+                End While
+            End Using
+            Return dt
+        End If
         Using zip = ZipFile.OpenRead(ruta)
             Dim compartidas As New List(Of String)
             Dim ss = zip.GetEntry("xl/sharedStrings.xml")
@@ -70,8 +87,7 @@ Public Class Excel_BL
                 If valores.Count = 0 Then Continue For
                 If primera Then
                     For i = 0 To valores.Keys.Max()
-                        Dim nombre = If(valores.ContainsKey(i) AndAlso valores(i) <> "", valores(i), "F" & (i + 1))
-                        dt.Columns.Add(If(dt.Columns.Contains(nombre), nombre & "_" & (i + 1), nombre), GetType(String))
+                        Titulo(dt, If(valores.ContainsKey(i), valores(i), ""), i)
                     Next
                     primera = False
                 Else
@@ -85,6 +101,12 @@ Public Class Excel_BL
         End Using
         Return dt
     End Function
+
+    ''' <summary>The column of the first row's cell i: its text, or F and its number when blank; a repeated name gets _ and its number.</summary>
+    Private Shared Sub Titulo(ByVal dt As DataTable, ByVal Texto As String, ByVal i As Integer)
+        Dim nombre = If(String.IsNullOrEmpty(Texto), "F" & (i + 1), Texto)
+        dt.Columns.Add(If(dt.Columns.Contains(nombre), nombre & "_" & (i + 1), nombre), GetType(String))
+    End Sub
 
     Private Shared Function Cargar(ByVal e As ZipArchiveEntry) As XDocument
         Using s = e.Open()
