@@ -50,6 +50,16 @@ Public Class MayoristaTests
     End Sub
 
     <Fact>
+    Public Sub Pedido_guarda_su_TRF_de_y_el_de_suministros_se_lista_en_consignacion()
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 3, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IMPORTE_TOTAL = 118, .IDINTERFACE_PEDIDO = 3, .IDTIPO_TRANSFERENCIA = 33,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118}})}
+        Dim BL As New Pedidos_BL
+        Assert.True(BL.nuevo(BE))
+        Assert.Equal(3, BL.traerPedidoPorId(BE.IDPEDIDO).IDINTERFACE_PEDIDO)
+        Assert.Single(BL.tranferenciaPedidosComercial(Today, Today, "a.idpedido = " & BE.IDPEDIDO).Rows)
+    End Sub
+
+    <Fact>
     Public Sub Pedido_se_registra_se_envia_a_aprobar_se_aprueba_y_se_anula()
         Dim BL As New Pedidos_BL, BE = Pedido()
         Dim filtro = "a.idpedido = " & BE.IDPEDIDO
