@@ -272,4 +272,17 @@ Public Class PantallasDevExpressTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub NuevoProductoMuestraElNombreDeCadaTipo()
+        Using pantalla As New NuevoProducto
+            pantalla.Show()
+            Application.DoEvents()
+            Dim caja = DirectCast(Ctl(pantalla, "rgProductos"), Control).Controls(0)
+            Dim tipos = caja.Controls.OfType(Of RadioButton)().ToList()
+            Assert.Equal({"Producto Terminado Padre/Hijo", "Producto Terminado - Solo Padre", "Telas", "Avios", "Otros"}, tipos.Select(Function(r) r.Text))
+            ' each caption (15 pt bold) has the height of its line, inside the chooser
+            Assert.All(tipos, Sub(r) Assert.True(r.Height >= r.Font.Height AndAlso r.Bottom <= caja.ClientSize.Height))
+        End Using
+    End Sub
+
 End Class
