@@ -285,4 +285,31 @@ Public Class PantallasDevExpressTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UnaSolicitudMarcadaSeRecepcionaConElBotonDeLaBarra()
+        Dim BE As New Compra_Solicitud_BE With {.Fecha_Solicitud = Today, .Fecha_entrega = Today.AddDays(3), .Codigo_moneda = "01", .Tipo_cambio = 3.5D,
+                                                .Titulo_uso = "RECEPCION DX", .Codigo_Estado = "03"}
+        BE.Detalles = New List(Of Compra_Solicitud_BE.DetalleBE) From {New Compra_Solicitud_BE.DetalleBE With {.Codigo_Producto = "P" & Now.Ticks, .Descripcion_Articulo = "PAPEL",
+                      .IdAlmacen = 1, .Cantidad_Solicitada = 1, .Codigo_UniMed = "01", .Importe_total = 10}}
+        Dim id = TelviZo.BusinessLogic.Compra_Solicitud_BL.Nuevo(BE, Nothing)
+        TelviZo.BusinessLogic.Compra_Solicitud_BL.envioAprobacion(id, "ADMIN")
+        TelviZo.BusinessLogic.Compra_Solicitud_BL.aprobarSC(id, TelviZo.BusinessLogic.Compra_Solicitud_BL.aprobacionesPedientesPorUsuario("ADMIN").Select("idsolicitud=" & id)(0)("idauditoria"))
+        Using pantalla As New SolicitudesRecepcion
+            pantalla.Show()
+            Dim trabajo = DirectCast(Ctl(pantalla, "BackgroundWorker1"), System.ComponentModel.BackgroundWorker), limite = Now.AddSeconds(60)
+            Do While (trabajo.IsBusy OrElse DirectCast(Ctl(pantalla, "gcCabecera"), DevExpress.XtraGrid.GridControl).DataSource Is Nothing) AndAlso Now < limite
+                Application.DoEvents()
+            Loop
+            Dim vista = DirectCast(Ctl(pantalla, "gvCabecera"), GridView), pendientes = Tabla(Ctl(pantalla, "gcCabecera"))
+            Dim fila = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idsolicitud")) = id)
+            ' the user ticks the request's check (Mono toggles it in edit mode) and then clicks the bar's Recepcionar
+            pendientes.CurrentCell = pendientes.Rows(fila).Cells(pendientes.Columns.OfType(Of DataGridViewCheckBoxColumn)().First().Index)
+            pendientes.BeginEdit(True)
+            DirectCast(pendientes.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+            GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pendientes, {New DataGridViewCellEventArgs(pendientes.CurrentCell.ColumnIndex, fila)})
+            DirectCast(Ctl(pantalla, "btnRecepcionar"), BarItem).PerformClick()
+        End Using
+        Assert.Equal("S", Ejecutar("SELECT flag_recepcionado FROM compras_solicitud_cabecera WHERE idsolicitud = @i", "@i", id))
+    End Sub
+
 End Class

@@ -178,6 +178,11 @@ namespace DevExpress.XtraGrid
             {
                 if (Table.CurrentCell is DataGridViewCheckBoxCell) Table.CommitEdit(DataGridViewDataErrorContexts.Commit);
             };
+            // Mono toggles a check cell in edit mode without telling it dirty: the tick is posted as it is made.
+            Table.CellContentClick += (s, e) =>
+            {
+                if (Table.CurrentCell is DataGridViewCheckBoxCell && Table.IsCurrentCellInEditMode) Table.EndEdit();
+            };
             Table.CellFormatting += (s, e) =>
             {
                 if (view == null || e.RowIndex < 0 || e.ColumnIndex >= columns.Count) return;
