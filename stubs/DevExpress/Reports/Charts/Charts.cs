@@ -127,7 +127,9 @@ namespace DevExpress.XtraCharts
         {
             if (string.IsNullOrEmpty(TextPattern))
             {
-                var v = options.ValueNumericOptions.Format == NumericFormat.General ? p.Value.ToString("#,0.##", CultureInfo.CurrentCulture) : options.ValueNumericOptions.Apply(p.Value);
+                // a pie's point (total given) shows its share of the whole as the percent, as its ValueAsPercent does
+                double value = options.ValueNumericOptions.Format == NumericFormat.Percent && total > 0 ? p.Value / total : p.Value;
+                var v = options.ValueNumericOptions.Format == NumericFormat.General ? p.Value.ToString("#,0.##", CultureInfo.CurrentCulture) : options.ValueNumericOptions.Apply(value);
                 return options.PointView == PointView.ArgumentAndValues ? p.Argument + ": " + v : options.PointView == PointView.Argument ? p.Argument : v;
             }
             return System.Text.RegularExpressions.Regex.Replace(TextPattern, @"\{(A|V|VP|S)(?::([^}]*))?\}", m =>
