@@ -115,14 +115,14 @@ Partial Class ColasPendientesProcesar
         Me.SplitContainerControl1.Panel2.Controls.Add(Me.gcDetalleColas)
         Me.SplitContainerControl1.Panel2.Text = "Panel2"
         Me.SplitContainerControl1.Size = New System.Drawing.Size(1327, 537)
-        Me.SplitContainerControl1.SplitterPosition = 63
+        Me.SplitContainerControl1.SplitterPosition = 90
         Me.SplitContainerControl1.TabIndex = 333
         Me.SplitContainerControl1.Text = "SplitContainerControl1"
         '
         'RadioGroup1
         '
         Me.RadioGroup1.EditValue = 0
-        Me.RadioGroup1.Location = New System.Drawing.Point(939, 15)
+        Me.RadioGroup1.Location = New System.Drawing.Point(101, 50)
         Me.RadioGroup1.MenuManager = Me.BarManager1
         Me.RadioGroup1.Name = "RadioGroup1"
         Me.RadioGroup1.Properties.Columns = 3
@@ -394,7 +394,7 @@ Partial Class ColasPendientesProcesar
         Me.btnBuscar.Appearance.Options.UseFont = True
         Me.btnBuscar.Image = CType(resources.GetObject("btnBuscar.Image"), System.Drawing.Image)
         Me.btnBuscar.ImageLocation = DevExpress.XtraEditors.ImageLocation.TopCenter
-        Me.btnBuscar.Location = New System.Drawing.Point(1177, 10)
+        Me.btnBuscar.Location = New System.Drawing.Point(939, 10)
         Me.btnBuscar.Name = "btnBuscar"
         Me.btnBuscar.Size = New System.Drawing.Size(51, 46)
         Me.btnBuscar.TabIndex = 224

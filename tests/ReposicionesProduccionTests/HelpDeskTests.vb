@@ -32,4 +32,12 @@ Public Class HelpDeskTests
         Assert.Empty(IncidenteTicket_BL.Listar_IncidenteTicket(Today, Today).Select("TICKET = " & ticket))
     End Sub
 
+    <Fact>
+    Public Sub Info_enviada_a_las_tiendas_se_ve_en_el_monitor_de_colas_del_dia()
+        Help_Desk_BL.EnviarInfoTienda()
+        Dim hoy = Today.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
+        Dim colas = Help_Desk_BL.Listar_Colas(" fecha BETWEEN '" & hoy & "' AND '" & hoy & "'")
+        Assert.NotEmpty(colas.Select("IPTIENDA = '127.0.0.1' AND queue LIKE 'info_tienda%' AND estado = '09' AND cantidad > 0"))
+    End Sub
+
 End Class
