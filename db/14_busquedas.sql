@@ -12,13 +12,13 @@ INSERT INTO mb_demo.ubigeo (codigo_ubigeo, codigo_ubigeo_real, ubigeo, codigo_pa
 ON CONFLICT DO NOTHING;
 
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
-    (4, 'codigo_vendedor', 'vendedor', 'Vendedores', 'SELECT a.codigo_vendedor, a.vendedor, a.vendedor AS persona, a.documento_identidad AS numero_identidad, NULLIF(a.idpersona, 0) AS idpersona, a.abreviado, a.direccion, a.telefono FROM vendedor a WHERE a.codigo_estado = ''01'''),
+    (4, 'codigo_vendedor', 'vendedor', 'Vendedores', 'SELECT a.codigo_vendedor, a.vendedor, a.vendedor AS persona, a.documento_identidad AS numero_identidad, NULLIF(a.idpersona, 0) AS idpersona, (SELECT MIN(t.tipo) FROM persona_tipo t WHERE t.idpersona = a.idpersona) AS tipo_persona, a.abreviado, a.direccion, a.telefono FROM vendedor a WHERE a.codigo_estado = ''01'''),
     (5047, 'codigo_vendedor', 'vendedor', 'Vendedores', 'SELECT a.codigo_vendedor, a.vendedor, a.documento_identidad, a.idpersona, a.abreviado FROM vendedor a WHERE a.codigo_estado = ''01'''),
     (5036, 'idpersona', 'persona', 'Clientes', 'SELECT * FROM busqueda_persona a'),
     (5037, 'idpersona', 'persona', 'Proveedores', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.tipo_identidad, p.direccion, p.telefono, p.email1, p.codigo_forpag, p.flag_pnatural, p.idcalificacion, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 2 WHERE p.codigo_estado = ''01'''),
     (5057, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
     (5050, 'idpersona', 'persona', 'Auxiliares', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.flag_multiple, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona WHERE p.codigo_estado = ''01'''),
-    (5065, 'codigo_vendedor', 'vendedor', 'Vendedores', 'SELECT a.codigo_vendedor, a.vendedor, a.vendedor AS persona, a.documento_identidad AS numero_identidad, NULLIF(a.idpersona, 0) AS idpersona, a.abreviado, a.direccion, a.telefono FROM vendedor a WHERE a.codigo_estado = ''01'''),
+    (5065, 'idpersona', 'persona', 'Personas', 'SELECT p.idpersona, p.persona, p.numero_identidad, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona WHERE p.codigo_estado = ''01'''),
     (30, 'codigo_producto', 'producto', 'Productos', 'SELECT * FROM busqueda_producto_venta a'),
     (5066, 'codigo_producto', 'producto', 'Productos', 'SELECT a.codigo_producto, a.producto, a.codigo_unimed, a.codigo_unimed AS "U.M.", a.codigo_padre, a.codigo_marca, a.precio, a.flag_inafecto, a.flag_icbper, a.flag_padre FROM productos a WHERE a.codigo_estado = ''01'''),
     (5048, 'centro_costo', 'descripcion', 'Centros de costo', 'SELECT a.idcc AS centro_costo, a.descripcion, a.anio, ''N'' AS flag_partida_obra FROM centro_costo a WHERE a.codigo_estado = ''01'''),

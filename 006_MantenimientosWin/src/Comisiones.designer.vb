@@ -131,7 +131,7 @@ Partial Class Comisiones
         Me.cboVendedor.Size = New System.Drawing.Size(300, 23)
         Me.cboVendedor.TabIndex = 0
         Me.cboVendedor.Tabla = Nothing
-        Me.cboVendedor.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Todos
+        Me.cboVendedor.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Vendedor
         Me.cboVendedor.VerRegistro = False
         '
         'LabelControl1
