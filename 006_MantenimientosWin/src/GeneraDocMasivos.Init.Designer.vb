@@ -141,397 +141,446 @@ Partial Class GeneraDocMasivos
         Me.btnNuevo.Caption = "Nuevo"
         Me.btnExportar.Caption = "Exportar"
         Me.btnSalir.Caption = "Salir"
-        Me.beProgreso.Caption = "be Progreso"
+        Me.beProgreso.Caption = "Progreso"
         Me.btnImportar.Caption = "Importar"
         Me.gcPrincipal.MainView = Me.gvPrincipal
         Me.gvPrincipal.GridControl = Me.gcPrincipal
         Me.gcDetalle.MainView = Me.gvDetalle
         Me.gvDetalle.GridControl = Me.gcDetalle
         Me.gcPrincipal.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemMarqueeProgressBar1, Me.chkOK, Me.cboMarcas, Me.cbEmpresa, Me.cboOferta, Me.chkTitulo, Me.cboTitulo})
-        Me.gvPrincipal.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn4, Me.GridColumn5, Me.GridColumn6, Me.GridColumn7, Me.GridColumn8, Me.GridColumn9, Me.GridColumn10, Me.GridColumn11, Me.GridColumn12, Me.GridColumn13, Me.GridColumn15, Me.GridColumn16, Me.colOrdenCliente, Me.colLocal, Me.GridColumn17, Me.GridColumn18, Me.GridColumn24, Me.GridColumn3, Me.colCodigo, Me.GridColumn19, Me.GridColumn20, Me.GridColumn25, Me.GridColumn29, Me.GridColumn2, Me.GridColumn1, Me.GridColumn14, Me.GridColumn21})
-        Me.GridColumn4.Caption = "Grid Column4"
+        ' The orders to attend (Cabecera of Pedidos_BL) and the lines of the chosen one, where only Atender Ahora is edited.
+        Me.gvPrincipal.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn4, Me.GridColumn5, Me.GridColumn6, Me.GridColumn7, Me.GridColumn8, Me.GridColumn9, Me.GridColumn10, Me.GridColumn11, Me.GridColumn12, Me.GridColumn13, Me.GridColumn15, Me.GridColumn16, Me.colOrdenCliente, Me.colLocal, Me.GridColumn17, Me.GridColumn18, Me.GridColumn24})
+        Me.GridColumn4.Caption = "Documento"
+        Me.GridColumn4.FieldName = "documento"
+        Me.GridColumn4.OptionsColumn.AllowEdit = False
         Me.GridColumn4.Visible = True
         Me.GridColumn4.VisibleIndex = 0
-        Me.GridColumn5.Caption = "Grid Column5"
+        Me.GridColumn5.Caption = "Fecha"
+        Me.GridColumn5.FieldName = "fecha"
+        Me.GridColumn5.OptionsColumn.AllowEdit = False
         Me.GridColumn5.Visible = True
         Me.GridColumn5.VisibleIndex = 1
-        Me.GridColumn6.Caption = "Grid Column6"
+        Me.GridColumn6.Caption = "Cliente"
+        Me.GridColumn6.FieldName = "persona"
+        Me.GridColumn6.OptionsColumn.AllowEdit = False
         Me.GridColumn6.Visible = True
         Me.GridColumn6.VisibleIndex = 2
-        Me.GridColumn7.Caption = "Grid Column7"
+        Me.GridColumn7.Caption = "RUC/DNI"
+        Me.GridColumn7.FieldName = "NUMERO_IDENTIDAD"
+        Me.GridColumn7.OptionsColumn.AllowEdit = False
         Me.GridColumn7.Visible = True
         Me.GridColumn7.VisibleIndex = 3
-        Me.GridColumn8.Caption = "Grid Column8"
+        Me.GridColumn8.Caption = "Almacén"
+        Me.GridColumn8.FieldName = "almacen"
+        Me.GridColumn8.OptionsColumn.AllowEdit = False
         Me.GridColumn8.Visible = True
         Me.GridColumn8.VisibleIndex = 4
-        Me.GridColumn9.Caption = "Grid Column9"
+        Me.GridColumn9.Caption = "Moneda"
+        Me.GridColumn9.FieldName = "moneda"
+        Me.GridColumn9.OptionsColumn.AllowEdit = False
         Me.GridColumn9.Visible = True
         Me.GridColumn9.VisibleIndex = 5
-        Me.GridColumn10.Caption = "Grid Column10"
+        Me.GridColumn10.Caption = "Forma Pago"
+        Me.GridColumn10.FieldName = "forma_pago"
+        Me.GridColumn10.OptionsColumn.AllowEdit = False
         Me.GridColumn10.Visible = True
         Me.GridColumn10.VisibleIndex = 6
-        Me.GridColumn11.Caption = "Grid Column11"
+        Me.GridColumn11.Caption = "Vendedor"
+        Me.GridColumn11.FieldName = "vendedor"
+        Me.GridColumn11.OptionsColumn.AllowEdit = False
         Me.GridColumn11.Visible = True
         Me.GridColumn11.VisibleIndex = 7
-        Me.GridColumn12.Caption = "Grid Column12"
+        Me.GridColumn12.Caption = "Total"
+        Me.GridColumn12.FieldName = "importe_total"
+        Me.GridColumn12.OptionsColumn.AllowEdit = False
         Me.GridColumn12.Visible = True
         Me.GridColumn12.VisibleIndex = 8
-        Me.GridColumn13.Caption = "Grid Column13"
+        Me.GridColumn13.Caption = "Cantidad"
+        Me.GridColumn13.FieldName = "cantidad"
+        Me.GridColumn13.OptionsColumn.AllowEdit = False
         Me.GridColumn13.Visible = True
         Me.GridColumn13.VisibleIndex = 9
-        Me.GridColumn15.Caption = "Grid Column15"
+        Me.GridColumn15.Caption = "Estado"
+        Me.GridColumn15.FieldName = "estado"
+        Me.GridColumn15.OptionsColumn.AllowEdit = False
         Me.GridColumn15.Visible = True
         Me.GridColumn15.VisibleIndex = 10
-        Me.GridColumn16.Caption = "Grid Column16"
+        Me.GridColumn16.Caption = "Tipo"
+        Me.GridColumn16.FieldName = "tipo"
+        Me.GridColumn16.OptionsColumn.AllowEdit = False
         Me.GridColumn16.Visible = True
         Me.GridColumn16.VisibleIndex = 11
         Me.colOrdenCliente.Caption = "Orden Cliente"
-        Me.colOrdenCliente.FieldName = "OrdenCliente"
+        Me.colOrdenCliente.FieldName = "orden_cliente"
+        Me.colOrdenCliente.OptionsColumn.AllowEdit = False
         Me.colOrdenCliente.Visible = True
         Me.colOrdenCliente.VisibleIndex = 12
         Me.colLocal.Caption = "Local"
-        Me.colLocal.FieldName = "Local"
+        Me.colLocal.FieldName = "local"
+        Me.colLocal.OptionsColumn.AllowEdit = False
         Me.colLocal.Visible = True
         Me.colLocal.VisibleIndex = 13
-        Me.GridColumn17.Caption = "Grid Column17"
+        Me.GridColumn17.Caption = "Comentario"
+        Me.GridColumn17.FieldName = "comentario"
+        Me.GridColumn17.OptionsColumn.AllowEdit = False
         Me.GridColumn17.Visible = True
         Me.GridColumn17.VisibleIndex = 14
-        Me.GridColumn18.Caption = "Grid Column18"
+        Me.GridColumn18.Caption = "Usuario"
+        Me.GridColumn18.FieldName = "usuario_creacion"
+        Me.GridColumn18.OptionsColumn.AllowEdit = False
         Me.GridColumn18.Visible = True
         Me.GridColumn18.VisibleIndex = 15
-        Me.GridColumn24.Caption = "Grid Column24"
+        Me.GridColumn24.Caption = "Id"
+        Me.GridColumn24.FieldName = "idpedido"
+        Me.GridColumn24.OptionsColumn.AllowEdit = False
         Me.GridColumn24.Visible = True
         Me.GridColumn24.VisibleIndex = 16
-        Me.GridColumn3.Caption = "Grid Column3"
+        Me.gvDetalle.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn3, Me.colCodigo, Me.GridColumn19, Me.GridColumn20, Me.GridColumn25, Me.GridColumn29, Me.GridColumn2, Me.GridColumn1, Me.GridColumn14, Me.GridColumn21})
+        Me.GridColumn3.Caption = "Item"
+        Me.GridColumn3.FieldName = "secuencia"
+        Me.GridColumn3.OptionsColumn.AllowEdit = False
         Me.GridColumn3.Visible = True
-        Me.GridColumn3.VisibleIndex = 17
-        Me.colCodigo.Caption = "Codigo"
-        Me.colCodigo.FieldName = "Codigo"
+        Me.GridColumn3.VisibleIndex = 0
+        Me.colCodigo.Caption = "Código"
+        Me.colCodigo.FieldName = "codigo_producto"
+        Me.colCodigo.OptionsColumn.AllowEdit = False
         Me.colCodigo.Visible = True
-        Me.colCodigo.VisibleIndex = 18
-        Me.GridColumn19.Caption = "Grid Column19"
+        Me.colCodigo.VisibleIndex = 1
+        Me.GridColumn19.Caption = "Producto"
+        Me.GridColumn19.FieldName = "producto"
+        Me.GridColumn19.OptionsColumn.AllowEdit = False
         Me.GridColumn19.Visible = True
-        Me.GridColumn19.VisibleIndex = 19
-        Me.GridColumn20.Caption = "Grid Column20"
+        Me.GridColumn19.VisibleIndex = 2
+        Me.GridColumn20.Caption = "U.M."
+        Me.GridColumn20.FieldName = "unidad_medida"
+        Me.GridColumn20.OptionsColumn.AllowEdit = False
         Me.GridColumn20.Visible = True
-        Me.GridColumn20.VisibleIndex = 20
-        Me.GridColumn25.Caption = "Grid Column25"
+        Me.GridColumn20.VisibleIndex = 3
+        Me.GridColumn25.Caption = "Cantidad"
+        Me.GridColumn25.FieldName = "cantidad"
+        Me.GridColumn25.OptionsColumn.AllowEdit = False
         Me.GridColumn25.Visible = True
-        Me.GridColumn25.VisibleIndex = 21
-        Me.GridColumn29.Caption = "Grid Column29"
+        Me.GridColumn25.VisibleIndex = 4
+        Me.GridColumn29.Caption = "Atendida"
+        Me.GridColumn29.FieldName = "cantidad_atendida"
+        Me.GridColumn29.OptionsColumn.AllowEdit = False
         Me.GridColumn29.Visible = True
-        Me.GridColumn29.VisibleIndex = 22
-        Me.GridColumn2.Caption = "Grid Column2"
+        Me.GridColumn29.VisibleIndex = 5
+        Me.GridColumn2.Caption = "Atender Ahora"
+        Me.GridColumn2.FieldName = "atender_ahora"
         Me.GridColumn2.Visible = True
-        Me.GridColumn2.VisibleIndex = 23
-        Me.GridColumn1.Caption = "Grid Column1"
+        Me.GridColumn2.VisibleIndex = 6
+        Me.GridColumn1.Caption = "Precio"
+        Me.GridColumn1.FieldName = "precio_publico"
+        Me.GridColumn1.OptionsColumn.AllowEdit = False
         Me.GridColumn1.Visible = True
-        Me.GridColumn1.VisibleIndex = 24
-        Me.GridColumn14.Caption = "Grid Column14"
+        Me.GridColumn1.VisibleIndex = 7
+        Me.GridColumn14.Caption = "% Dscto"
+        Me.GridColumn14.FieldName = "porcentaje_descuento"
+        Me.GridColumn14.OptionsColumn.AllowEdit = False
         Me.GridColumn14.Visible = True
-        Me.GridColumn14.VisibleIndex = 25
-        Me.GridColumn21.Caption = "Grid Column21"
+        Me.GridColumn14.VisibleIndex = 8
+        Me.GridColumn21.Caption = "Stock"
+        Me.GridColumn21.FieldName = "stock"
+        Me.GridColumn21.OptionsColumn.AllowEdit = False
         Me.GridColumn21.Visible = True
-        Me.GridColumn21.VisibleIndex = 26
-        Me.GroupControl1.Location = New System.Drawing.Point(12, 40)
-        Me.GroupControl1.Name = "GroupControl1"
-        Me.GroupControl1.Size = New System.Drawing.Size(240, 22)
-        Me.lblProgreso.Location = New System.Drawing.Point(272, 40)
-        Me.lblProgreso.Name = "lblProgreso"
-        Me.lblProgreso.Size = New System.Drawing.Size(240, 22)
-        Me.lblProgreso.Text = "Progreso"
-        Me.LabelControl10.Location = New System.Drawing.Point(532, 40)
-        Me.LabelControl10.Name = "LabelControl10"
-        Me.LabelControl10.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl10.Text = "Label Control10"
-        Me.busCliente2.Location = New System.Drawing.Point(12, 70)
-        Me.busCliente2.Name = "busCliente2"
-        Me.busCliente2.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl14.Location = New System.Drawing.Point(272, 70)
-        Me.LabelControl14.Name = "LabelControl14"
-        Me.LabelControl14.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl14.Text = "Label Control14"
-        Me.btnBuscar.Location = New System.Drawing.Point(532, 70)
-        Me.btnBuscar.Name = "btnBuscar"
-        Me.btnBuscar.Size = New System.Drawing.Size(240, 22)
-        Me.btnBuscar.Text = "Buscar"
-        Me.txtNumeroDocumentoAlmacen.Location = New System.Drawing.Point(12, 100)
-        Me.txtNumeroDocumentoAlmacen.Name = "txtNumeroDocumentoAlmacen"
-        Me.txtNumeroDocumentoAlmacen.Size = New System.Drawing.Size(240, 22)
-        Me.cboSeriesAlmacen.Location = New System.Drawing.Point(272, 100)
-        Me.cboSeriesAlmacen.Name = "cboSeriesAlmacen"
-        Me.cboSeriesAlmacen.Size = New System.Drawing.Size(240, 22)
-        Me.lblNumeroAlmacen.Location = New System.Drawing.Point(532, 100)
-        Me.lblNumeroAlmacen.Name = "lblNumeroAlmacen"
-        Me.lblNumeroAlmacen.Size = New System.Drawing.Size(240, 22)
-        Me.lblNumeroAlmacen.Text = "Numero Almacen"
-        Me.lblSerieAlmacen.Location = New System.Drawing.Point(12, 130)
-        Me.lblSerieAlmacen.Name = "lblSerieAlmacen"
-        Me.lblSerieAlmacen.Size = New System.Drawing.Size(240, 22)
-        Me.lblSerieAlmacen.Text = "Serie Almacen"
-        Me.rgDocumentoAlmacen.Location = New System.Drawing.Point(272, 130)
-        Me.rgDocumentoAlmacen.Name = "rgDocumentoAlmacen"
-        Me.rgDocumentoAlmacen.Size = New System.Drawing.Size(240, 22)
-        Me.lbldocumentosAlmacen.Location = New System.Drawing.Point(532, 130)
-        Me.lbldocumentosAlmacen.Name = "lbldocumentosAlmacen"
-        Me.lbldocumentosAlmacen.Size = New System.Drawing.Size(240, 22)
-        Me.lbldocumentosAlmacen.Text = "documentos Almacen"
-        Me.chIncluyeIGV.Location = New System.Drawing.Point(12, 160)
-        Me.chIncluyeIGV.Name = "chIncluyeIGV"
-        Me.chIncluyeIGV.Size = New System.Drawing.Size(240, 22)
-        Me.chIncluyeIGV.Text = "ch Incluye IGV"
-        Me.chAfectaInventario.Location = New System.Drawing.Point(272, 160)
-        Me.chAfectaInventario.Name = "chAfectaInventario"
-        Me.chAfectaInventario.Size = New System.Drawing.Size(240, 22)
-        Me.chAfectaInventario.Text = "ch Afecta Inventario"
-        Me.txtObs.Location = New System.Drawing.Point(532, 160)
-        Me.txtObs.Name = "txtObs"
-        Me.txtObs.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl6.Location = New System.Drawing.Point(12, 190)
-        Me.LabelControl6.Name = "LabelControl6"
-        Me.LabelControl6.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl6.Text = "Label Control6"
-        Me.cbMovimiento.Location = New System.Drawing.Point(272, 190)
-        Me.cbMovimiento.Name = "cbMovimiento"
-        Me.cbMovimiento.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl12.Location = New System.Drawing.Point(532, 190)
-        Me.LabelControl12.Name = "LabelControl12"
-        Me.LabelControl12.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl12.Text = "Label Control12"
-        Me.LabelControl5.Location = New System.Drawing.Point(12, 220)
-        Me.LabelControl5.Name = "LabelControl5"
-        Me.LabelControl5.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl5.Text = "Label Control5"
-        Me.LabelControl20.Location = New System.Drawing.Point(272, 220)
-        Me.LabelControl20.Name = "LabelControl20"
-        Me.LabelControl20.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl20.Text = "Label Control20"
-        Me.cboMotivo.Location = New System.Drawing.Point(532, 220)
-        Me.cboMotivo.Name = "cboMotivo"
-        Me.cboMotivo.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl3.Location = New System.Drawing.Point(12, 250)
-        Me.LabelControl3.Name = "LabelControl3"
-        Me.LabelControl3.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl3.Text = "Label Control3"
-        Me.busAlmacen.Location = New System.Drawing.Point(272, 250)
-        Me.busAlmacen.Name = "busAlmacen"
-        Me.busAlmacen.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl7.Location = New System.Drawing.Point(532, 250)
-        Me.LabelControl7.Name = "LabelControl7"
-        Me.LabelControl7.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl7.Text = "Label Control7"
-        Me.cboVendedor.Location = New System.Drawing.Point(12, 280)
-        Me.cboVendedor.Name = "cboVendedor"
-        Me.cboVendedor.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl4.Location = New System.Drawing.Point(272, 280)
-        Me.LabelControl4.Name = "LabelControl4"
-        Me.LabelControl4.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl4.Text = "Label Control4"
-        Me.txtNumero.Location = New System.Drawing.Point(532, 280)
-        Me.txtNumero.Name = "txtNumero"
-        Me.txtNumero.Size = New System.Drawing.Size(240, 22)
-        Me.txtTipoCambio.Location = New System.Drawing.Point(12, 310)
-        Me.txtTipoCambio.Name = "txtTipoCambio"
-        Me.txtTipoCambio.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl1.Location = New System.Drawing.Point(272, 310)
-        Me.LabelControl1.Name = "LabelControl1"
-        Me.LabelControl1.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl1.Text = "Label Control1"
-        Me.cbSerie.Location = New System.Drawing.Point(532, 310)
-        Me.cbSerie.Name = "cbSerie"
-        Me.cbSerie.Size = New System.Drawing.Size(240, 22)
-        Me.lblAlmacen.Location = New System.Drawing.Point(12, 340)
-        Me.lblAlmacen.Name = "lblAlmacen"
-        Me.lblAlmacen.Size = New System.Drawing.Size(240, 22)
-        Me.lblAlmacen.Text = "Almacen"
-        Me.LabelControl2.Location = New System.Drawing.Point(272, 340)
-        Me.LabelControl2.Name = "LabelControl2"
-        Me.LabelControl2.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl2.Text = "Label Control2"
-        Me.deFechaEmision.Location = New System.Drawing.Point(532, 340)
-        Me.deFechaEmision.Name = "deFechaEmision"
-        Me.deFechaEmision.Size = New System.Drawing.Size(240, 22)
-        Me.busDocumento.Location = New System.Drawing.Point(12, 370)
-        Me.busDocumento.Name = "busDocumento"
-        Me.busDocumento.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl8.Location = New System.Drawing.Point(272, 370)
-        Me.LabelControl8.Name = "LabelControl8"
-        Me.LabelControl8.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl8.Text = "Label Control8"
-        Me.cbMoneda.Location = New System.Drawing.Point(532, 370)
-        Me.cbMoneda.Name = "cbMoneda"
-        Me.cbMoneda.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl22.Location = New System.Drawing.Point(12, 400)
-        Me.LabelControl22.Name = "LabelControl22"
-        Me.LabelControl22.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl22.Text = "Label Control22"
-        Me.deFechaVencimiento.Location = New System.Drawing.Point(272, 400)
-        Me.deFechaVencimiento.Name = "deFechaVencimiento"
-        Me.deFechaVencimiento.Size = New System.Drawing.Size(240, 22)
-        Me.cbFormaPago.Location = New System.Drawing.Point(532, 400)
-        Me.cbFormaPago.Name = "cbFormaPago"
-        Me.cbFormaPago.Size = New System.Drawing.Size(240, 22)
-        Me.btnCliente.Location = New System.Drawing.Point(12, 430)
-        Me.btnCliente.Name = "btnCliente"
-        Me.btnCliente.Size = New System.Drawing.Size(240, 22)
-        Me.btnCliente.Text = "Cliente"
-        Me.busCliente.Location = New System.Drawing.Point(272, 430)
-        Me.busCliente.Name = "busCliente"
-        Me.busCliente.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl13.Location = New System.Drawing.Point(532, 430)
-        Me.LabelControl13.Name = "LabelControl13"
-        Me.LabelControl13.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl13.Text = "Label Control13"
-        Me.LabelControl16.Location = New System.Drawing.Point(12, 460)
-        Me.LabelControl16.Name = "LabelControl16"
-        Me.LabelControl16.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl16.Text = "Label Control16"
-        Me.LabelControl15.Location = New System.Drawing.Point(272, 460)
-        Me.LabelControl15.Name = "LabelControl15"
-        Me.LabelControl15.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl15.Text = "Label Control15"
-        Me.LabelControl17.Location = New System.Drawing.Point(532, 460)
-        Me.LabelControl17.Name = "LabelControl17"
-        Me.LabelControl17.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl17.Text = "Label Control17"
-        Me.LabelControl18.Location = New System.Drawing.Point(12, 490)
-        Me.LabelControl18.Name = "LabelControl18"
-        Me.LabelControl18.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl18.Text = "Label Control18"
-        Me.LabelControl19.Location = New System.Drawing.Point(272, 490)
-        Me.LabelControl19.Name = "LabelControl19"
-        Me.LabelControl19.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl19.Text = "Label Control19"
-        Me.txtImporteTotal.Location = New System.Drawing.Point(532, 490)
-        Me.txtImporteTotal.Name = "txtImporteTotal"
-        Me.txtImporteTotal.Size = New System.Drawing.Size(240, 22)
-        Me.txtImporteDescuento.Location = New System.Drawing.Point(12, 520)
-        Me.txtImporteDescuento.Name = "txtImporteDescuento"
-        Me.txtImporteDescuento.Size = New System.Drawing.Size(240, 22)
-        Me.txtImporteImpuesto.Location = New System.Drawing.Point(272, 520)
-        Me.txtImporteImpuesto.Name = "txtImporteImpuesto"
-        Me.txtImporteImpuesto.Size = New System.Drawing.Size(240, 22)
-        Me.txtImporteNeto.Location = New System.Drawing.Point(532, 520)
-        Me.txtImporteNeto.Name = "txtImporteNeto"
-        Me.txtImporteNeto.Size = New System.Drawing.Size(240, 22)
-        Me.cboEmpresas.Location = New System.Drawing.Point(12, 550)
-        Me.cboEmpresas.Name = "cboEmpresas"
-        Me.cboEmpresas.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl21.Location = New System.Drawing.Point(272, 550)
-        Me.LabelControl21.Name = "LabelControl21"
-        Me.LabelControl21.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl21.Text = "Label Control21"
-        Me.txtPorcPercepcion.Location = New System.Drawing.Point(532, 550)
-        Me.txtPorcPercepcion.Name = "txtPorcPercepcion"
-        Me.txtPorcPercepcion.Size = New System.Drawing.Size(240, 22)
-        Me.lblPorcPercepcion.Location = New System.Drawing.Point(12, 580)
-        Me.lblPorcPercepcion.Name = "lblPorcPercepcion"
-        Me.lblPorcPercepcion.Size = New System.Drawing.Size(240, 22)
-        Me.lblPorcPercepcion.Text = "Porc Percepcion"
-        Me.txtImportePercepcion.Location = New System.Drawing.Point(272, 580)
-        Me.txtImportePercepcion.Name = "txtImportePercepcion"
-        Me.txtImportePercepcion.Size = New System.Drawing.Size(240, 22)
-        Me.lblImportePercepcion.Location = New System.Drawing.Point(532, 580)
-        Me.lblImportePercepcion.Name = "lblImportePercepcion"
-        Me.lblImportePercepcion.Size = New System.Drawing.Size(240, 22)
-        Me.lblImportePercepcion.Text = "Importe Percepcion"
-        Me.LabelControl23.Location = New System.Drawing.Point(12, 610)
-        Me.LabelControl23.Name = "LabelControl23"
-        Me.LabelControl23.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl23.Text = "Label Control23"
-        Me.LabelControl24.Location = New System.Drawing.Point(272, 610)
+        Me.GridColumn21.VisibleIndex = 9
+        Me.gvPrincipal.OptionsBehavior.Editable = False
+        Me.LabelControl24.Location = New System.Drawing.Point(13, 43)
         Me.LabelControl24.Name = "LabelControl24"
-        Me.LabelControl24.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl24.Text = "Label Control24"
-        Me.deFechaFin.Location = New System.Drawing.Point(532, 610)
-        Me.deFechaFin.Name = "deFechaFin"
-        Me.deFechaFin.Size = New System.Drawing.Size(240, 22)
-        Me.deFechaInicio.Location = New System.Drawing.Point(12, 640)
+        Me.LabelControl24.Size = New System.Drawing.Size(25, 15)
+        Me.LabelControl24.Text = "Del :"
+        Me.deFechaInicio.Location = New System.Drawing.Point(42, 40)
         Me.deFechaInicio.Name = "deFechaInicio"
-        Me.deFechaInicio.Size = New System.Drawing.Size(240, 22)
-        Me.SplitContainerControl1.Location = New System.Drawing.Point(12, 670)
-        Me.SplitContainerControl1.Name = "SplitContainerControl1"
-        Me.SplitContainerControl1.Size = New System.Drawing.Size(760, 300)
-        Me.SplitContainerControl2.Location = New System.Drawing.Point(12, 980)
-        Me.SplitContainerControl2.Name = "SplitContainerControl2"
-        Me.SplitContainerControl2.Size = New System.Drawing.Size(760, 300)
-        Me.gcPrincipal.Location = New System.Drawing.Point(12, 1290)
+        Me.deFechaInicio.Size = New System.Drawing.Size(90, 22)
+        Me.LabelControl23.Location = New System.Drawing.Point(148, 43)
+        Me.LabelControl23.Name = "LabelControl23"
+        Me.LabelControl23.Size = New System.Drawing.Size(16, 15)
+        Me.LabelControl23.Text = "Al :"
+        Me.deFechaFin.Location = New System.Drawing.Point(168, 40)
+        Me.deFechaFin.Name = "deFechaFin"
+        Me.deFechaFin.Size = New System.Drawing.Size(90, 22)
+        Me.LabelControl14.Location = New System.Drawing.Point(269, 43)
+        Me.LabelControl14.Name = "LabelControl14"
+        Me.LabelControl14.Size = New System.Drawing.Size(48, 16)
+        Me.LabelControl14.Text = "Cliente :"
+        Me.busCliente2.Location = New System.Drawing.Point(320, 40)
+        Me.busCliente2.Name = "busCliente2"
+        Me.busCliente2.Size = New System.Drawing.Size(449, 22)
+        Me.btnBuscar.Location = New System.Drawing.Point(772, 37)
+        Me.btnBuscar.Name = "btnBuscar"
+        Me.btnBuscar.Size = New System.Drawing.Size(80, 27)
+        Me.btnBuscar.Text = "Buscar"
+        Me.lblProgreso.Location = New System.Drawing.Point(870, 43)
+        Me.lblProgreso.Name = "lblProgreso"
+        Me.lblProgreso.Size = New System.Drawing.Size(120, 16)
+        Me.lblProgreso.Text = "Procesando ..."
+        Me.LabelControl10.Location = New System.Drawing.Point(10, 72)
+        Me.LabelControl10.Name = "LabelControl10"
+        Me.LabelControl10.Size = New System.Drawing.Size(200, 16)
+        Me.LabelControl10.Text = "Pedidos por atender"
+        Me.gcPrincipal.Location = New System.Drawing.Point(10, 90)
         Me.gcPrincipal.Name = "gcPrincipal"
-        Me.gcPrincipal.Size = New System.Drawing.Size(760, 300)
-        Me.gcDetalle.Location = New System.Drawing.Point(12, 1600)
+        Me.gcPrincipal.Size = New System.Drawing.Size(590, 300)
+        Me.LabelControl8.Location = New System.Drawing.Point(626, 76)
+        Me.LabelControl8.Name = "LabelControl8"
+        Me.LabelControl8.Size = New System.Drawing.Size(74, 16)
+        Me.LabelControl8.Text = "Documento :"
+        Me.busDocumento.Location = New System.Drawing.Point(702, 74)
+        Me.busDocumento.Name = "busDocumento"
+        Me.busDocumento.Size = New System.Drawing.Size(199, 22)
+        Me.LabelControl4.Location = New System.Drawing.Point(929, 77)
+        Me.LabelControl4.Name = "LabelControl4"
+        Me.LabelControl4.Size = New System.Drawing.Size(38, 16)
+        Me.LabelControl4.Text = "Serie :"
+        Me.cbSerie.Location = New System.Drawing.Point(970, 74)
+        Me.cbSerie.Name = "cbSerie"
+        Me.cbSerie.Size = New System.Drawing.Size(90, 22)
+        Me.LabelControl20.Location = New System.Drawing.Point(1067, 76)
+        Me.LabelControl20.Name = "LabelControl20"
+        Me.LabelControl20.Size = New System.Drawing.Size(28, 16)
+        Me.LabelControl20.Text = "Nro :"
+        Me.txtNumero.Location = New System.Drawing.Point(1098, 74)
+        Me.txtNumero.Name = "txtNumero"
+        Me.txtNumero.Size = New System.Drawing.Size(90, 22)
+        Me.LabelControl2.Location = New System.Drawing.Point(655, 100)
+        Me.LabelControl2.Name = "LabelControl2"
+        Me.LabelControl2.Size = New System.Drawing.Size(44, 16)
+        Me.LabelControl2.Text = "Fecha :"
+        Me.deFechaEmision.Location = New System.Drawing.Point(702, 98)
+        Me.deFechaEmision.Name = "deFechaEmision"
+        Me.deFechaEmision.Size = New System.Drawing.Size(90, 22)
+        Me.LabelControl22.Location = New System.Drawing.Point(816, 101)
+        Me.LabelControl22.Name = "LabelControl22"
+        Me.LabelControl22.Size = New System.Drawing.Size(54, 16)
+        Me.LabelControl22.Text = "Moneda :"
+        Me.cbMoneda.Location = New System.Drawing.Point(873, 98)
+        Me.cbMoneda.Name = "cbMoneda"
+        Me.cbMoneda.Size = New System.Drawing.Size(187, 22)
+        Me.LabelControl1.Location = New System.Drawing.Point(1063, 101)
+        Me.LabelControl1.Name = "LabelControl1"
+        Me.LabelControl1.Size = New System.Drawing.Size(32, 16)
+        Me.LabelControl1.Text = "T.C. :"
+        Me.txtTipoCambio.Location = New System.Drawing.Point(1098, 98)
+        Me.txtTipoCambio.Name = "txtTipoCambio"
+        Me.txtTipoCambio.Size = New System.Drawing.Size(89, 22)
+        Me.LabelControl21.Location = New System.Drawing.Point(640, 125)
+        Me.LabelControl21.Name = "LabelControl21"
+        Me.LabelControl21.Size = New System.Drawing.Size(60, 16)
+        Me.LabelControl21.Text = "Empresa :"
+        Me.cboEmpresas.Location = New System.Drawing.Point(702, 122)
+        Me.cboEmpresas.Name = "cboEmpresas"
+        Me.cboEmpresas.Size = New System.Drawing.Size(358, 22)
+        Me.LabelControl5.Location = New System.Drawing.Point(621, 149)
+        Me.LabelControl5.Name = "LabelControl5"
+        Me.LabelControl5.Size = New System.Drawing.Size(79, 16)
+        Me.LabelControl5.Text = "Forma Pago :"
+        Me.cbFormaPago.Location = New System.Drawing.Point(702, 146)
+        Me.cbFormaPago.Name = "cbFormaPago"
+        Me.cbFormaPago.Size = New System.Drawing.Size(250, 22)
+        Me.LabelControl19.Location = New System.Drawing.Point(958, 149)
+        Me.LabelControl19.Name = "LabelControl19"
+        Me.LabelControl19.Size = New System.Drawing.Size(80, 16)
+        Me.LabelControl19.Text = "Vencimiento :"
+        Me.deFechaVencimiento.Location = New System.Drawing.Point(1040, 146)
+        Me.deFechaVencimiento.Name = "deFechaVencimiento"
+        Me.deFechaVencimiento.Size = New System.Drawing.Size(148, 22)
+        Me.LabelControl3.Location = New System.Drawing.Point(655, 173)
+        Me.LabelControl3.Name = "LabelControl3"
+        Me.LabelControl3.Size = New System.Drawing.Size(45, 16)
+        Me.LabelControl3.Text = "Motivo :"
+        Me.cboMotivo.Location = New System.Drawing.Point(702, 170)
+        Me.cboMotivo.Name = "cboMotivo"
+        Me.cboMotivo.Size = New System.Drawing.Size(212, 22)
+        Me.lblAlmacen.Location = New System.Drawing.Point(936, 173)
+        Me.lblAlmacen.Name = "lblAlmacen"
+        Me.lblAlmacen.Size = New System.Drawing.Size(59, 16)
+        Me.lblAlmacen.Text = "Almacén :"
+        Me.busAlmacen.Location = New System.Drawing.Point(998, 170)
+        Me.busAlmacen.Name = "busAlmacen"
+        Me.busAlmacen.Size = New System.Drawing.Size(190, 22)
+        Me.LabelControl7.Location = New System.Drawing.Point(637, 197)
+        Me.LabelControl7.Name = "LabelControl7"
+        Me.LabelControl7.Size = New System.Drawing.Size(63, 16)
+        Me.LabelControl7.Text = "Vendedor :"
+        Me.cboVendedor.Location = New System.Drawing.Point(702, 194)
+        Me.cboVendedor.Name = "cboVendedor"
+        Me.cboVendedor.Size = New System.Drawing.Size(213, 22)
+        Me.LabelControl12.Location = New System.Drawing.Point(922, 197)
+        Me.LabelControl12.Name = "LabelControl12"
+        Me.LabelControl12.Size = New System.Drawing.Size(73, 16)
+        Me.LabelControl12.Text = "Movimiento :"
+        Me.cbMovimiento.Location = New System.Drawing.Point(998, 194)
+        Me.cbMovimiento.Name = "cbMovimiento"
+        Me.cbMovimiento.Size = New System.Drawing.Size(190, 22)
+        Me.btnCliente.Location = New System.Drawing.Point(621, 218)
+        Me.btnCliente.Name = "btnCliente"
+        Me.btnCliente.Size = New System.Drawing.Size(75, 22)
+        Me.btnCliente.Text = "Cliente :"
+        Me.busCliente.Location = New System.Drawing.Point(702, 218)
+        Me.busCliente.Name = "busCliente"
+        Me.busCliente.Size = New System.Drawing.Size(486, 22)
+        Me.chAfectaInventario.Location = New System.Drawing.Point(613, 243)
+        Me.chAfectaInventario.Name = "chAfectaInventario"
+        Me.chAfectaInventario.Size = New System.Drawing.Size(124, 22)
+        Me.chAfectaInventario.Text = "Afecta Inventario"
+        Me.chIncluyeIGV.Location = New System.Drawing.Point(743, 243)
+        Me.chIncluyeIGV.Name = "chIncluyeIGV"
+        Me.chIncluyeIGV.Size = New System.Drawing.Size(125, 22)
+        Me.chIncluyeIGV.Text = "Incluye IGV"
+        Me.LabelControl6.Location = New System.Drawing.Point(620, 270)
+        Me.LabelControl6.Name = "LabelControl6"
+        Me.LabelControl6.Size = New System.Drawing.Size(79, 16)
+        Me.LabelControl6.Text = "Observación :"
+        Me.txtObs.Location = New System.Drawing.Point(702, 267)
+        Me.txtObs.Name = "txtObs"
+        Me.txtObs.Size = New System.Drawing.Size(486, 22)
+        Me.lbldocumentosAlmacen.Location = New System.Drawing.Point(612, 296)
+        Me.lbldocumentosAlmacen.Name = "lbldocumentosAlmacen"
+        Me.lbldocumentosAlmacen.Size = New System.Drawing.Size(88, 16)
+        Me.lbldocumentosAlmacen.Text = "Doc. Almacén :"
+        Me.rgDocumentoAlmacen.Location = New System.Drawing.Point(702, 292)
+        Me.rgDocumentoAlmacen.Name = "rgDocumentoAlmacen"
+        Me.rgDocumentoAlmacen.Size = New System.Drawing.Size(260, 26)
+        Me.lblSerieAlmacen.Location = New System.Drawing.Point(970, 296)
+        Me.lblSerieAlmacen.Name = "lblSerieAlmacen"
+        Me.lblSerieAlmacen.Size = New System.Drawing.Size(38, 16)
+        Me.lblSerieAlmacen.Text = "Serie :"
+        Me.cboSeriesAlmacen.Location = New System.Drawing.Point(1010, 293)
+        Me.cboSeriesAlmacen.Name = "cboSeriesAlmacen"
+        Me.cboSeriesAlmacen.Size = New System.Drawing.Size(80, 22)
+        Me.lblNumeroAlmacen.Location = New System.Drawing.Point(1094, 296)
+        Me.lblNumeroAlmacen.Name = "lblNumeroAlmacen"
+        Me.lblNumeroAlmacen.Size = New System.Drawing.Size(28, 16)
+        Me.lblNumeroAlmacen.Text = "Nro :"
+        Me.txtNumeroDocumentoAlmacen.Location = New System.Drawing.Point(1124, 293)
+        Me.txtNumeroDocumentoAlmacen.Name = "txtNumeroDocumentoAlmacen"
+        Me.txtNumeroDocumentoAlmacen.Size = New System.Drawing.Size(64, 22)
+        Me.lblPorcPercepcion.Location = New System.Drawing.Point(612, 328)
+        Me.lblPorcPercepcion.Name = "lblPorcPercepcion"
+        Me.lblPorcPercepcion.Size = New System.Drawing.Size(88, 16)
+        Me.lblPorcPercepcion.Text = "% Percepción :"
+        Me.txtPorcPercepcion.Location = New System.Drawing.Point(702, 325)
+        Me.txtPorcPercepcion.Name = "txtPorcPercepcion"
+        Me.txtPorcPercepcion.Size = New System.Drawing.Size(80, 22)
+        Me.lblImportePercepcion.Location = New System.Drawing.Point(800, 328)
+        Me.lblImportePercepcion.Name = "lblImportePercepcion"
+        Me.lblImportePercepcion.Size = New System.Drawing.Size(72, 16)
+        Me.lblImportePercepcion.Text = "Percepción :"
+        Me.txtImportePercepcion.Location = New System.Drawing.Point(874, 325)
+        Me.txtImportePercepcion.Name = "txtImportePercepcion"
+        Me.txtImportePercepcion.Size = New System.Drawing.Size(100, 22)
+        Me.LabelControl18.Location = New System.Drawing.Point(10, 398)
+        Me.LabelControl18.Name = "LabelControl18"
+        Me.LabelControl18.Size = New System.Drawing.Size(200, 16)
+        Me.LabelControl18.Text = "Detalle del pedido"
+        Me.gcDetalle.Location = New System.Drawing.Point(10, 416)
         Me.gcDetalle.Name = "gcDetalle"
-        Me.gcDetalle.Size = New System.Drawing.Size(760, 300)
-        Me.GridSplitContainer2.Location = New System.Drawing.Point(12, 1910)
-        Me.GridSplitContainer2.Name = "GridSplitContainer2"
-        Me.GridSplitContainer2.Size = New System.Drawing.Size(760, 300)
-        Me.GridSplitContainer1.Location = New System.Drawing.Point(12, 2220)
+        Me.gcDetalle.Size = New System.Drawing.Size(1178, 190)
+        Me.LabelControl17.Location = New System.Drawing.Point(10, 617)
+        Me.LabelControl17.Name = "LabelControl17"
+        Me.LabelControl17.Size = New System.Drawing.Size(40, 16)
+        Me.LabelControl17.Text = "Neto :"
+        Me.txtImporteNeto.Location = New System.Drawing.Point(52, 614)
+        Me.txtImporteNeto.Name = "txtImporteNeto"
+        Me.txtImporteNeto.Size = New System.Drawing.Size(100, 22)
+        Me.LabelControl16.Location = New System.Drawing.Point(170, 617)
+        Me.LabelControl16.Name = "LabelControl16"
+        Me.LabelControl16.Size = New System.Drawing.Size(68, 16)
+        Me.LabelControl16.Text = "Descuento :"
+        Me.txtImporteDescuento.Location = New System.Drawing.Point(240, 614)
+        Me.txtImporteDescuento.Name = "txtImporteDescuento"
+        Me.txtImporteDescuento.Size = New System.Drawing.Size(100, 22)
+        Me.LabelControl15.Location = New System.Drawing.Point(358, 617)
+        Me.LabelControl15.Name = "LabelControl15"
+        Me.LabelControl15.Size = New System.Drawing.Size(40, 16)
+        Me.LabelControl15.Text = "I.G.V. :"
+        Me.txtImporteImpuesto.Location = New System.Drawing.Point(400, 614)
+        Me.txtImporteImpuesto.Name = "txtImporteImpuesto"
+        Me.txtImporteImpuesto.Size = New System.Drawing.Size(100, 22)
+        Me.LabelControl13.Location = New System.Drawing.Point(518, 617)
+        Me.LabelControl13.Name = "LabelControl13"
+        Me.LabelControl13.Size = New System.Drawing.Size(40, 16)
+        Me.LabelControl13.Text = "Total :"
+        Me.txtImporteTotal.Location = New System.Drawing.Point(560, 614)
+        Me.txtImporteTotal.Name = "txtImporteTotal"
+        Me.txtImporteTotal.Size = New System.Drawing.Size(100, 22)
+        ' Containers of the lost layout that hold nothing here.
+        Me.GroupControl1.Name = "GroupControl1"
+        Me.GroupControl1.Visible = False
+        Me.SplitContainerControl1.Name = "SplitContainerControl1"
+        Me.SplitContainerControl1.Visible = False
+        Me.SplitContainerControl2.Name = "SplitContainerControl2"
+        Me.SplitContainerControl2.Visible = False
         Me.GridSplitContainer1.Name = "GridSplitContainer1"
-        Me.GridSplitContainer1.Size = New System.Drawing.Size(760, 300)
-        Me.Controls.Add(Me.GroupControl1)
-        Me.Controls.Add(Me.lblProgreso)
-        Me.Controls.Add(Me.SplitContainerControl1)
-        Me.Controls.Add(Me.SplitContainerControl2)
-        Me.Controls.Add(Me.LabelControl10)
-        Me.Controls.Add(Me.busCliente2)
+        Me.GridSplitContainer1.Visible = False
+        Me.GridSplitContainer2.Name = "GridSplitContainer2"
+        Me.GridSplitContainer2.Visible = False
+        Me.Controls.Add(Me.LabelControl24)
+        Me.Controls.Add(Me.deFechaInicio)
+        Me.Controls.Add(Me.LabelControl23)
+        Me.Controls.Add(Me.deFechaFin)
         Me.Controls.Add(Me.LabelControl14)
-        Me.Controls.Add(Me.gcPrincipal)
+        Me.Controls.Add(Me.busCliente2)
         Me.Controls.Add(Me.btnBuscar)
-        Me.Controls.Add(Me.gcDetalle)
-        Me.Controls.Add(Me.txtNumeroDocumentoAlmacen)
-        Me.Controls.Add(Me.cboSeriesAlmacen)
-        Me.Controls.Add(Me.lblNumeroAlmacen)
-        Me.Controls.Add(Me.lblSerieAlmacen)
-        Me.Controls.Add(Me.rgDocumentoAlmacen)
-        Me.Controls.Add(Me.lbldocumentosAlmacen)
-        Me.Controls.Add(Me.chIncluyeIGV)
-        Me.Controls.Add(Me.chAfectaInventario)
-        Me.Controls.Add(Me.txtObs)
-        Me.Controls.Add(Me.LabelControl6)
-        Me.Controls.Add(Me.cbMovimiento)
-        Me.Controls.Add(Me.LabelControl12)
-        Me.Controls.Add(Me.LabelControl5)
+        Me.Controls.Add(Me.lblProgreso)
+        Me.Controls.Add(Me.LabelControl10)
+        Me.Controls.Add(Me.gcPrincipal)
+        Me.Controls.Add(Me.LabelControl8)
+        Me.Controls.Add(Me.busDocumento)
+        Me.Controls.Add(Me.LabelControl4)
+        Me.Controls.Add(Me.cbSerie)
         Me.Controls.Add(Me.LabelControl20)
-        Me.Controls.Add(Me.cboMotivo)
+        Me.Controls.Add(Me.txtNumero)
+        Me.Controls.Add(Me.LabelControl2)
+        Me.Controls.Add(Me.deFechaEmision)
+        Me.Controls.Add(Me.LabelControl22)
+        Me.Controls.Add(Me.cbMoneda)
+        Me.Controls.Add(Me.LabelControl1)
+        Me.Controls.Add(Me.txtTipoCambio)
+        Me.Controls.Add(Me.LabelControl21)
+        Me.Controls.Add(Me.cboEmpresas)
+        Me.Controls.Add(Me.LabelControl5)
+        Me.Controls.Add(Me.cbFormaPago)
+        Me.Controls.Add(Me.LabelControl19)
+        Me.Controls.Add(Me.deFechaVencimiento)
         Me.Controls.Add(Me.LabelControl3)
+        Me.Controls.Add(Me.cboMotivo)
+        Me.Controls.Add(Me.lblAlmacen)
         Me.Controls.Add(Me.busAlmacen)
         Me.Controls.Add(Me.LabelControl7)
         Me.Controls.Add(Me.cboVendedor)
-        Me.Controls.Add(Me.LabelControl4)
-        Me.Controls.Add(Me.txtNumero)
-        Me.Controls.Add(Me.txtTipoCambio)
-        Me.Controls.Add(Me.LabelControl1)
-        Me.Controls.Add(Me.cbSerie)
-        Me.Controls.Add(Me.lblAlmacen)
-        Me.Controls.Add(Me.LabelControl2)
-        Me.Controls.Add(Me.deFechaEmision)
-        Me.Controls.Add(Me.busDocumento)
-        Me.Controls.Add(Me.LabelControl8)
-        Me.Controls.Add(Me.cbMoneda)
-        Me.Controls.Add(Me.LabelControl22)
-        Me.Controls.Add(Me.deFechaVencimiento)
-        Me.Controls.Add(Me.cbFormaPago)
+        Me.Controls.Add(Me.LabelControl12)
+        Me.Controls.Add(Me.cbMovimiento)
         Me.Controls.Add(Me.btnCliente)
         Me.Controls.Add(Me.busCliente)
-        Me.Controls.Add(Me.LabelControl13)
-        Me.Controls.Add(Me.LabelControl16)
-        Me.Controls.Add(Me.LabelControl15)
-        Me.Controls.Add(Me.LabelControl17)
-        Me.Controls.Add(Me.LabelControl18)
-        Me.Controls.Add(Me.LabelControl19)
-        Me.Controls.Add(Me.txtImporteTotal)
-        Me.Controls.Add(Me.txtImporteDescuento)
-        Me.Controls.Add(Me.txtImporteImpuesto)
-        Me.Controls.Add(Me.txtImporteNeto)
-        Me.Controls.Add(Me.cboEmpresas)
-        Me.Controls.Add(Me.LabelControl21)
-        Me.Controls.Add(Me.txtPorcPercepcion)
+        Me.Controls.Add(Me.chAfectaInventario)
+        Me.Controls.Add(Me.chIncluyeIGV)
+        Me.Controls.Add(Me.LabelControl6)
+        Me.Controls.Add(Me.txtObs)
+        Me.Controls.Add(Me.lbldocumentosAlmacen)
+        Me.Controls.Add(Me.rgDocumentoAlmacen)
+        Me.Controls.Add(Me.lblSerieAlmacen)
+        Me.Controls.Add(Me.cboSeriesAlmacen)
+        Me.Controls.Add(Me.lblNumeroAlmacen)
+        Me.Controls.Add(Me.txtNumeroDocumentoAlmacen)
         Me.Controls.Add(Me.lblPorcPercepcion)
-        Me.Controls.Add(Me.txtImportePercepcion)
+        Me.Controls.Add(Me.txtPorcPercepcion)
         Me.Controls.Add(Me.lblImportePercepcion)
-        Me.Controls.Add(Me.LabelControl23)
-        Me.Controls.Add(Me.LabelControl24)
-        Me.Controls.Add(Me.deFechaFin)
-        Me.Controls.Add(Me.deFechaInicio)
+        Me.Controls.Add(Me.txtImportePercepcion)
+        Me.Controls.Add(Me.LabelControl18)
+        Me.Controls.Add(Me.gcDetalle)
+        Me.Controls.Add(Me.LabelControl17)
+        Me.Controls.Add(Me.txtImporteNeto)
+        Me.Controls.Add(Me.LabelControl16)
+        Me.Controls.Add(Me.txtImporteDescuento)
+        Me.Controls.Add(Me.LabelControl15)
+        Me.Controls.Add(Me.txtImporteImpuesto)
+        Me.Controls.Add(Me.LabelControl13)
+        Me.Controls.Add(Me.txtImporteTotal)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.SplitContainerControl1)
+        Me.Controls.Add(Me.SplitContainerControl2)
         Me.Controls.Add(Me.GridSplitContainer2)
         Me.Controls.Add(Me.GridSplitContainer1)
         Me.Controls.Add(Me.barDockControlTop)
@@ -539,6 +588,21 @@ Partial Class GeneraDocMasivos
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         ' Key and text columns of the lookups, as the sibling screens' designers give them.
+        Me.busCliente.CargarTodo = True
+        Me.busCliente2.CargarTodo = True
+        Me.busDocumento.CargarTodo = True
+        Me.cboVendedor.CargarTodo = True
+        Me.busCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Entidad_SegunAcceso
+        Me.busCliente2.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Entidad_SegunAcceso
+        Me.busDocumento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.DOCUMENTO_EMISION
+        Me.cboVendedor.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.VENDEDORES
+        Me.chIncluyeIGV.Properties.ValueChecked = "N"
+        Me.chIncluyeIGV.Properties.ValueUnchecked = "S"
+        Me.chAfectaInventario.Properties.ValueChecked = "S"
+        Me.chAfectaInventario.Properties.ValueUnchecked = "N"
+        Me.chIncluyeIGV.EditValue = "N"
+        Me.chAfectaInventario.EditValue = "N"
+        Me.rgDocumentoAlmacen.Properties.Columns = 2
         Me.cbFormaPago.Properties.ValueMember = "codigo_forpag"
         Me.cbFormaPago.Properties.DisplayMember = "forma_pago"
         Me.cboEmpresas.Properties.ValueMember = "idempresa"
@@ -560,9 +624,9 @@ Partial Class GeneraDocMasivos
         Me.cboOferta.ValueMember = "idoferta"
         Me.cboOferta.DisplayMember = "oferta"
         Me.rgDocumentoAlmacen.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("005", "Guia de Remision"), New DevExpress.XtraEditors.Controls.RadioGroupItem("008", "Salida de Mercaderia")})
-        Me.ClientSize = New System.Drawing.Size(784, 2570)
+        Me.ClientSize = New System.Drawing.Size(1200, 645)
         Me.Name = "GeneraDocMasivos"
-        Me.Text = "Genera Doc Masivos"
+        Me.Text = "Generación Masiva de Documentos"
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

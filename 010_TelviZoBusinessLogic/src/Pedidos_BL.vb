@@ -7,9 +7,9 @@ Public Class Pedidos_BL
         "a.idpersona, p.persona, p.numero_identidad AS NUMERO_IDENTIDAD, a.idalmacen, al.almacen, a.codigo_moneda, m.moneda, a.codigo_forpag, f.forma_pago, a.idvendedor, " &
         "v.vendedor, z.zona, a.idlocal, l.agencia AS local, a.importe_neto, a.importe_descuento, a.importe_impuesto, a.importe_total, a.descuento_importe, a.importe_flete, " &
         "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total END AS importe_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE 0 END AS importe_dolares, " &
-        "a.porcentaje_impuesto AS igv, a.comentario, a.direccion_entrega, a.orden_cliente, a.codigo_estado, e.estado, a.flag_aprobado, a.fecha_aprobacion, a.usuario_aprobador, " &
+        "a.porcentaje_impuesto AS igv, COALESCE(a.comentario, '') AS comentario, a.direccion_entrega, a.orden_cliente, a.codigo_estado, e.estado, a.flag_aprobado, a.fecha_aprobacion, a.usuario_aprobador, " &
         "a.idecommerce AS IDECOMMERCE, a.idorder AS IDORDER, a.idpedido_tipo AS IDPEDIDO_TIPO, t.descripcion AS tipo, 0 AS IDINTERFACE_PEDIDO, a.idusuario, " &
-        "a.idusuario AS usuario_creacion, a.obs_rechazado, a.idauditoria, (SELECT SUM(x.cantidad) FROM pedido_detalle x WHERE x.idpedido = a.idpedido) AS cantidad " &
+        "a.idusuario AS usuario_creacion, a.obs_rechazado, a.idauditoria, a.idsucursal, a.porc_descuento, a.flag_cola, COALESCE(a.payment_gateway, '') AS payment_gateway, COALESCE(a.flag_precio_imponible, 'N') AS flag_precio_imponible, (SELECT SUM(x.cantidad) FROM pedido_detalle x WHERE x.idpedido = a.idpedido) AS cantidad " &
         "FROM pedido a LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN almacen al ON al.idalmacen = a.idalmacen " &
         "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN forma_pago f ON f.codigo_forpag = a.codigo_forpag " &
         "LEFT JOIN vendedor v ON v.codigo_vendedor = a.idvendedor LEFT JOIN zona_comercial z ON z.idzona = v.idzona LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
@@ -19,7 +19,7 @@ Public Class Pedidos_BL
     Private Const Detalle As String = "SELECT a.idpedido, a.secuencia, a.codigo_padre, a.codigo_producto, COALESCE(a.producto, pr.producto) AS producto, COALESCE(a.sku_cliente, '') AS sku_cliente, " &
         "a.cantidad, a.cantidad_atendida, a.cantidad_atendida AS atendido_almacen, a.cantidad - a.cantidad_atendida AS diferencia, a.precio_unitario, a.precio_bruto, a.precio_publico, a.porcentaje_descuento, a.descuento, " &
         "a.porcentaje_impuesto, a.importe, a.importe AS importes, a.importe_neto, a.importe_impuesto, a.importe_total, a.flag_inafecto, 'N' AS flag_titulo, 0 AS idoferta, 0 AS precio_titulo, " &
-        "COALESCE(a.obs, '') AS obs, a.flag_gasto_envio, a.codigo_estado, pr.codigo_unimed, pr.codigo_unimed AS unidad_medida, b.idempresa, b.idsucursal, b.idalmacen, " &
+        "COALESCE(a.obs, '') AS obs, a.flag_gasto_envio, a.codigo_estado, pr.codigo_unimed, pr.codigo_unimed AS unidad_medida, (SELECT u.codigo_tributario FROM unidad_medida u WHERE u.codigo_unimed = pr.codigo_unimed) AS codigo_sunat, b.idempresa, b.idsucursal, b.idalmacen, " &
         "COALESCE((SELECT SUM(s.saldo) FROM almacen_saldo s WHERE s.codigo_producto = a.codigo_producto AND s.idalmacen = b.idalmacen), 0) AS stock, " &
         "a.cantidad + COALESCE((SELECT SUM(s.saldo) FROM almacen_saldo s WHERE s.codigo_producto = a.codigo_producto AND s.idalmacen = b.idalmacen), 0) AS ""StockDisponible"" " &
         "FROM pedido_detalle a JOIN pedido b ON b.idpedido = a.idpedido LEFT JOIN producto pr ON pr.codigo_producto = a.codigo_producto"

@@ -80,4 +80,31 @@ Public Class PantallasOtrasTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub GeneraDocMasivosListaElPedidoAprobadoYGeneraSuFactura()
+        Dim BL As New TelviZo.BusinessLogic.Pedidos_BL
+        Dim ped As New Pedidos_BE With {.IDPERSONA = 3, .IDALMACEN = 1, .IDSUCURSAL = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IMPORTE_NETO = 100, .IMPORTE_IMPUESTO = 18, .IMPORTE_TOTAL = 118,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118}})}
+        Assert.True(BL.nuevo(ped))
+        BL.envioAprobacion(ped.IDPEDIDO, "VENTAS")
+        Assert.True(BL.aprobarPedido(ped.IDPEDIDO, BL.traerPedidoPorId(ped.IDPEDIDO).IDAUDITORIA))
+        Using pantalla As New GeneraDocMasivos
+            pantalla.Show()
+            Ctl(pantalla, "btnBuscar").PerformClick()
+            Dim gv = Ctl(pantalla, "gvPrincipal"), limite = Now.AddSeconds(30)
+            Do
+                System.Windows.Forms.Application.DoEvents()
+            Loop Until Ctl(pantalla, "btnNuevo").Enabled OrElse Now > limite
+            Dim fila = Enumerable.Range(0, gv.RowCount).First(Function(i) CInt(gv.GetRowCellValue(i, "idpedido")) = ped.IDPEDIDO)
+            gv.FocusedRowHandle = fila
+            pantalla.verDetalle()
+            Do
+                System.Windows.Forms.Application.DoEvents()
+            Loop Until Ctl(pantalla, "gcPrincipal").Enabled OrElse Now > limite
+            Ctl(pantalla, "busDocumento").Codigo = "001"
+            pantalla.Grabar_Venta()
+        End Using
+        Assert.Equal("001", Ejecutar("SELECT MAX(c.codigo_documento) FROM detalle_documento d JOIN cabecera_documento c ON c.idtransaccion = d.idtransaccion WHERE d.idpedido = @p", "@p", ped.IDPEDIDO))
+    End Sub
+
 End Class
