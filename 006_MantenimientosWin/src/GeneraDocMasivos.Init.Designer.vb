@@ -280,8 +280,8 @@ Partial Class GeneraDocMasivos
         Me.GridColumn14.OptionsColumn.AllowEdit = False
         Me.GridColumn14.Visible = True
         Me.GridColumn14.VisibleIndex = 8
-        Me.GridColumn21.Caption = "Stock"
-        Me.GridColumn21.FieldName = "stock"
+        Me.GridColumn21.Caption = "Stock Disp."
+        Me.GridColumn21.FieldName = "StockDisponible"
         Me.GridColumn21.OptionsColumn.AllowEdit = False
         Me.GridColumn21.Visible = True
         Me.GridColumn21.VisibleIndex = 9

@@ -6,7 +6,8 @@ Imports System.Collections.Generic
 Public Class Compra_Orden_BL
 
     ' The columns the order trays bind (Tran_Orden_Compra, Tran_Orden_Compra_List, bandejaAprobacion*); am is the
-    ' creation movement of the order's audit trail (the filters use am.usuario).
+    ' creation movement of the order's audit trail (the filters use am.usuario); the order's area is the cost centre
+    ' its screen's finder (Centro_Costo) gives.
     Friend Const Lista As String = "SELECT a.idorden, a.numero_orden, a.codigo_documento, d.abreviado AS tipo_documento, " &
         "d.abreviado || '-' || CAST(a.numero_orden AS varchar(10)) AS documento, a.fecha_emision, a.fecha_entrega, a.fecha_vencimiento, a.titulo_uso, " &
         "at.descripcion AS area_trabajo, pr.proyecto, a.idproyecto, a.idpersona, p.persona, a.idauditoria, a.codigo_moneda, m.abreviado AS mon, m.moneda, a.tipo_cambio, " &
@@ -24,7 +25,7 @@ Public Class Compra_Orden_BL
         "(SELECT MIN(al.almacen) FROM compras_orden_detalle x JOIN almacen al ON al.idalmacen = x.idalmacen WHERE x.idorden = a.idorden) AS almacen " &
         "FROM compras_orden_cabecera a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN persona p ON p.idpersona = a.idpersona " &
         "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
-        "LEFT JOIN m_area_trabajo at ON at.area_trabajo = a.area_trabajo LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto " &
+        "LEFT JOIN centro_costo at ON CAST(at.idcc AS varchar(10)) = a.area_trabajo LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto " &
         "LEFT JOIN auditoria_movimiento am ON am.idauditoria = a.idauditoria AND am.secuencia = 1 WHERE 1 = 1"
 
     Friend Const Detalle As String = "SELECT b.idorden, b.secuencia, b.codigo_producto, b.descripcion_articulo AS producto, b.descripcion_articulo, b.marca, b.flag_inafecto, " &
@@ -33,6 +34,7 @@ Public Class Compra_Orden_BL
         "b.idalmacen, b.fecha_entrega, b.centro_costo, b.partida, b.cuenta, b.idmaquinaria, b.idproyecto, " &
         "(SELECT SUM(z.cantidad_solicitada) FROM compras_orden_detalle_distribucion z WHERE z.idorden = b.idorden AND z.codigo_producto = b.codigo_producto) AS cantidad_distribuida, " &
         "sd.cantidad_solicitada, sd.cantidad_atendida AS cantidad_atendida_solicitud, sc.idauditoria AS idauditoria_solicitud, al.abreviado, pr.codigo_barras, " &
+        "(SELECT MAX(u.abreviado) FROM unidad_medida u WHERE u.codigo_unimed = b.codigo_unimed) AS abreviadoUM, " &
         "pr.categoria, pr.linea, pr.precio AS pvp, (SELECT MIN(c.codigo_compra) FROM producto_compra c WHERE c.codigo_producto = b.codigo_producto) AS codigo_compra, " &
         "(SELECT MAX(pa.descripcion) FROM partida pa WHERE pa.partida = b.partida) AS nombre_partida, CAST(NULL AS varchar(250)) AS titulo_uso, 0 AS idauditoria_proforma, " &
         "CAST(0 AS numeric(18,4)) AS cantidad_proforma, CAST(0 AS numeric(18,4)) AS cantidad_atendida_proforma, CAST(0 AS numeric(18,4)) AS cantidad_oc_solicitada, " &
@@ -49,9 +51,14 @@ Public Class Compra_Orden_BL
                            "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
-    ''' <summary>The same list without the orders already in the import's table of purchases (column idorden).</summary>
+    ''' <summary>The same list without the orders already in the import's table of purchases (column idorden); documento is the
+    ''' order's number, as the import screen reads it (ImportacionesEdit.ClickOrden).</summary>
     Public Shared Function Listar_Todos_Cabecera_Impo(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String, ByVal Compras As DataTable) As DataTable
         Dim dt = Listar_Todos_Cabecera(FechaIni, FechaFin, Filtro)
+        For Each r As DataRow In dt.Rows
+            r("documento") = CStr(r("numero_orden"))
+        Next
+        dt.AcceptChanges()
         If Compras IsNot Nothing AndAlso Compras.Columns.Contains("idorden") Then
             For Each r As DataRow In dt.Select()
                 If Compras.Select("idorden = " & CInt(r("idorden"))).Length > 0 Then r.Delete()

@@ -25,7 +25,7 @@ Public Class Compra_Solicitud_BL
     Private Const Detalle As String = "SELECT b.idsolicitud, b.codigo_producto, b.descripcion_articulo, b.descripcion_articulo AS producto, b.idalmacen, b.marca, b.flag_inafecto, " &
         "b.cantidad_solicitada, b.obs_item, b.codigo_unimed, b.codigo_presentacion, b.precio_referencial, b.idpersona_proveedor_ref, b.cantidad_proforma, b.cantidad_atendida, " &
         "b.cantidad_solicitada - b.cantidad_atendida AS cantidad_pendiente, b.centro_costo, b.importe_total, b.fecha_entrega, b.codigo_estado, e.estado, b.partida, b.cuenta, " &
-        "b.tipo_compra, b.tipo_compra AS codigo_compra, " &
+        "b.tipo_compra, (SELECT MIN(c.codigo_compra) FROM producto_compra c WHERE c.codigo_producto = b.codigo_producto) AS codigo_compra, " &
         "(SELECT SUM(x.cantidad) FROM compras_orden_detalle x JOIN compras_orden_cabecera y ON y.idorden = x.idorden WHERE x.idsolicitud = b.idsolicitud AND x.codigo_producto = b.codigo_producto AND y.codigo_estado <> '05') AS cantidad_oc_solicitada, " &
         "(SELECT MAX(x.idorden) FROM compras_orden_detalle x WHERE x.idsolicitud = b.idsolicitud AND x.codigo_producto = b.codigo_producto) AS idorden, " &
         "a.numero_solicitud, a.numero_solicitud AS numero_solicitud_doc, a.idauditoria, a.idauditoria AS idauditoria_solicitud, a.area_trabajo, a.titulo_uso, a.fecha_solicitud, a.idproyecto, " &
@@ -58,14 +58,18 @@ Public Class Compra_Solicitud_BL
         Return Datos.Tabla(Detalle & " WHERE a.flag_aprobado = 'S' AND a.codigo_estado <> '05' AND b.codigo_estado <> '05' ORDER BY a.idsolicitud, b.codigo_producto")
     End Function
 
-    ''' <summary>Request lines of the product (empty: every product) made between the dates; Resumen: one row per request.</summary>
+    ''' <summary>Request lines of the product (empty: every product) made between the dates, with the request's document, project
+    ''' and note; Resumen: each line with the orders it went into (number, the order's and the request's quantity).</summary>
     Public Shared Function traerSolicitudesPorCodigo(ByVal FechaIni As Date, ByVal FechaFin As Date, ByVal Codigo_Producto As Object, ByVal Resumen As Object) As DataTable
-        Dim sql = Detalle & " WHERE a.fecha_solicitud >= @ini AND a.fecha_solicitud < @fin AND a.codigo_estado <> '05' AND (@p = '' OR b.codigo_producto = @p)"
+        Dim sql = "SELECT d.*, 'SC-' || CAST(d.numero_solicitud AS varchar(10)) AS documento, py.proyecto, s.observacion AS obs FROM (" & Detalle &
+                  " WHERE a.fecha_solicitud >= @ini AND a.fecha_solicitud < @fin AND a.codigo_estado <> '05' AND (@p = '' OR b.codigo_producto = @p)) d " &
+                  "JOIN compras_solicitud_cabecera s ON s.idsolicitud = d.idsolicitud LEFT JOIN proyecto py ON py.idproyecto = d.idproyecto"
         If CBool(If(Resumen, False)) Then
-            sql = "SELECT d.idsolicitud, d.numero_solicitud, d.fecha_solicitud, d.area_trabajo, d.titulo_uso, d.user_creacion, SUM(d.cantidad_solicitada) AS cantidad_solicitada, " &
-                  "SUM(d.cantidad_atendida) AS cantidad_atendida FROM (" & sql & ") d GROUP BY d.idsolicitud, d.numero_solicitud, d.fecha_solicitud, d.area_trabajo, d.titulo_uso, d.user_creacion"
+            sql = "SELECT r.*, oc.numero_orden, oc.cantidad AS cantidad_oc, r.cantidad_solicitada AS cantidad_sc FROM (" & sql & ") r LEFT JOIN (SELECT x.idsolicitud, " &
+                  "x.codigo_producto, x.cantidad, o.numero_orden FROM compras_orden_detalle x JOIN compras_orden_cabecera o ON o.idorden = x.idorden WHERE o.codigo_estado <> '05') oc " &
+                  "ON oc.idsolicitud = r.idsolicitud AND oc.codigo_producto = r.codigo_producto"
         End If
-        Return Datos.Tabla(sql & " ORDER BY 1", "@ini", FechaIni.Date, "@fin", FechaFin.Date.AddDays(1), "@p", CStr(If(Codigo_Producto, "")))
+        Return Datos.Tabla(sql & " ORDER BY 1, 2", "@ini", FechaIni.Date, "@fin", FechaFin.Date.AddDays(1), "@p", CStr(If(Codigo_Producto, "")))
     End Function
 
     Public Shared Function Listar_Todos_Detalles_Distribuciones(ByVal IdSolicitud As Object, ByVal Filtro As String) As DataTable
@@ -104,13 +108,14 @@ Public Class Compra_Solicitud_BL
         Return CDate(Datos.Escalar("SELECT GETDATE()"))
     End Function
 
-    ''' <summary>Inserts the request (next number) with its lines and distributions; lines without their own distributions
-    ''' take the rows of TBDist with their product. Returns the new id.</summary>
+    ''' <summary>Inserts the request (next number; generated, 03, when no state is given) with its lines and distributions;
+    ''' lines without their own distributions take the rows of TBDist with their product. Returns the new id.</summary>
     Public Shared Function Nuevo(ByVal BE As Compra_Solicitud_BE, ByVal TBDist As DataTable) As Integer
         Using l As New Datos.Lote()
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "CREACION")
             BE.Numero_Solicitud = CInt(l.Escalar("SELECT COALESCE(MAX(numero_solicitud), 0) + 1 FROM compras_solicitud_cabecera"))
             If String.IsNullOrEmpty(BE.Usuario_creacion) Then BE.Usuario_creacion = Datos.Usuario()
+            If String.IsNullOrEmpty(BE.Codigo_Estado) Then BE.Codigo_Estado = "03"
             BE.IdSolicitud = l.Insertar("INSERT INTO compras_solicitud_cabecera (numero_solicitud, " & Campos & ", idempresa, idauditoria) VALUES (@Numero_Solicitud, " &
                                         Valores() & ", @empresa, @IdAuditoria)", Datos.DeBE(BE, "@empresa", Datos.IdEmpresa()))
             GrabarDetalles(l, BE, TBDist)

@@ -7,19 +7,22 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>One row per wholesale document with its collections and balance, alias a inside; callers append given SQL
     ''' filters and close the parenthesis: Cartera &amp; " AND ..." &amp; ") a WHERE ...".</summary>
-    Friend Const Cartera As String = "SELECT * FROM (SELECT a.idtransaccion, a.codigo_documento, c.abreviado AS abreviado, a.numero_serie, a.numero_documento, " &
+    Friend Const Cartera As String = "SELECT *, importe_total_soles AS importe_neto_cobrar_soles, importe_total_dolares AS importe_neto_cobrar_dolares, " &
+        "importe_acuenta_soles AS importe_a_cuenta_total_soles, importe_acuenta_dolares AS importe_a_cuenta_total_dolares, saldo_total_soles AS importe_saldo_total_soles, " &
+        "saldo_total_dolares AS importe_saldo_total_dolares FROM (SELECT a.idtransaccion, a.codigo_documento, c.abreviado AS abreviado, a.numero_serie, a.numero_documento, " &
         "a.documento, a.documento AS doc, a.documento AS comprobante, a.fecha_documento, a.fecha_documento AS fecha, a.fecha_documento AS fecha_emision, a.fecha_vencimiento, " &
-        "a.fecha_vencimiento AS vencimiento, CAST(CURRENT_DATE - CAST(a.fecha_vencimiento AS date) AS int) AS dias_vence, a.fecha_creacion, a.idpersona, a.idpersona AS codigo_cliente, " &
+        "a.fecha_vencimiento AS vencimiento, CAST(CURRENT_DATE - CAST(a.fecha_vencimiento AS date) AS int) AS dias_vence, a.fecha_creacion, a.idpersona, a.idpersona AS codigo_cliente, COALESCE(NULLIF(a.tipo_persona, 0), 1) AS tipo_persona, " &
+        "a.idproyecto, (SELECT pr.proyecto FROM proyecto pr WHERE pr.idproyecto = a.idproyecto) AS proyecto, " &
         "b.persona, b.persona AS nombre_cliente, b.nombre_comercial, b.numero_identidad, b.direccion_entrega, b.distrito, b.ubigeo, b.ubigeo AS codigo_ubigeo, " &
         "b.departamento AS dpto, b.ciudad AS provincia, a.codigo_banco AS banco, (SELECT MIN(cd.idcredito) FROM credito_documento cd WHERE cd.idtransaccion = a.idtransaccion) AS nro_credito, " &
         "a.codigo_moneda, d.abreviado AS mon, d.moneda, COALESCE(m.cobrado, 0) AS importe_amortizacion, " &
         "a.tipo_cambio, a.codigo_forpag, f.forma_pago, a.idvendedor, v.vendedor, z.zona, a.iddistribucion, a.idpedido, a.idkardex, a.idvoucher, 0 AS idauditoria_vou, " &
-        "0 AS idauditoria_kardex, 0 AS idprovision, a.glosa, a.comentario, a.documento_ref AS referencia, a.numero_unico, a.codigo_estado, e.estado, a.flag_contabilizado, " &
+        "0 AS idauditoria_kardex, 0 AS idprovision, COALESCE(a.glosa, '') AS glosa, a.comentario, a.documento_ref AS referencia, a.numero_unico, a.codigo_estado, e.estado, a.flag_contabilizado, " &
         "a.importe_subtotal, a.importe_impuesto AS importe_igv, a.importe_descuento, a.importe_inafecto, a.importe_icbper, a.importe_total, a.importe_total AS total, " &
         "COALESCE(m.cobrado, 0) AS importe_acuenta, a.importe_total - COALESCE(m.cobrado, 0) AS saldo, a.usuario_creacion, a.maquina_creacion, a.idauditoria, " &
-        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total END AS importe_total_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE 0 END AS importe_total_dolares, " &
-        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_subtotal END AS importe_subtotal_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_subtotal ELSE 0 END AS importe_subtotal_dolares, " &
-        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_impuesto END AS importe_igv_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_impuesto ELSE 0 END AS importe_igv_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total * a.tipo_cambio ELSE a.importe_total END AS importe_total_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE COALESCE(a.importe_total / NULLIF(a.tipo_cambio, 0), 0) END AS importe_total_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_subtotal * a.tipo_cambio ELSE a.importe_subtotal END AS importe_subtotal_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_subtotal ELSE COALESCE(a.importe_subtotal / NULLIF(a.tipo_cambio, 0), 0) END AS importe_subtotal_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_impuesto * a.tipo_cambio ELSE a.importe_impuesto END AS importe_igv_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_impuesto ELSE COALESCE(a.importe_impuesto / NULLIF(a.tipo_cambio, 0), 0) END AS importe_igv_dolares, " &
         "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE COALESCE(m.cobrado, 0) END AS importe_acuenta_soles, CASE WHEN a.codigo_moneda = '02' THEN COALESCE(m.cobrado, 0) ELSE 0 END AS importe_acuenta_dolares, " &
         "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total - COALESCE(m.cobrado, 0) END AS importe_saldo_soles, " &
         "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS importe_saldo_dolares, " &
@@ -40,8 +43,8 @@ Public Class Documento_Transaccion_BL
     Private Const Movimientos As String = "SELECT a.idtransaccion, a.movimiento, a.fecha, a.fecha_cobranza, a.codigo_forma_pagoventa, f.forma_pagoventa AS forma_pago, a.codigo_moneda, " &
         "a.importe, a.importe_mn, a.importe_me, a.importe_mn AS importe_soles, a.importe_me AS importe_dolares, a.tipo_cambio, a.importe_retenido, a.codigo_banco, a.cuenta_banco, " &
         "a.numero_cheque, a.banco_cheque, a.flag_cheque, a.glosa, a.documento_referencia, a.documento_referencia AS recibo_cobranza, a.iddistribucion, a.idpedido, a.idliquidacion, " &
-        "a.idvoucher, a.idvoucher_cobranza, a.flag_contabilizado, a.idvendedor, a.codigo_estado, a.idauditoria, c.documento, c.idpersona, c.codigo_documento, c.codigo_forpag " &
-        "FROM movimiento_documento a JOIN cabecera_documento c ON c.idtransaccion = a.idtransaccion " &
+        "a.idvoucher, a.idvoucher_cobranza, a.flag_contabilizado, a.idvendedor, a.codigo_estado, a.idauditoria, h.documento, h.idpersona, h.codigo_documento, h.codigo_forpag " &
+        "FROM movimiento_documento a JOIN cabecera_documento h ON h.idtransaccion = a.idtransaccion LEFT JOIN documento c ON c.codigo_documento = h.codigo_documento " &
         "LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = a.codigo_forma_pagoventa WHERE a.codigo_estado <> '05'"
 
     ''' <summary>Wholesale documents of the period (dates unset: all) with their balance; Filtro is given SQL over a (document),
@@ -53,7 +56,7 @@ Public Class Documento_Transaccion_BL
                                                  Optional ByVal Cancelados As Boolean = False, Optional ByVal Con_Saldo As Boolean = False, Optional ByVal Todos As Boolean = False,
                                                  Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False) As DataTable
         Dim saldo = If(Con_Saldo, " WHERE a.saldo <> 0", If(Cancelados, " WHERE a.saldo = 0", ""))
-        Return Datos.Booleano(Datos.Tabla("SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, s.centro_costo, 0 AS puntos_aplicados, " &
+        Return Datos.Booleano(Datos.Tabla("SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, x.flag_percepcion, x.importe_percepcion, s.centro_costo, 0 AS puntos_aplicados, " &
                            "COALESCE((SELECT MAX(y.idvoucher_cobranza) FROM movimiento_documento y WHERE y.idtransaccion = a.idtransaccion AND y.codigo_estado <> '05'), 0) AS idvoucher_cobranza, " &
                            "COALESCE((SELECT k.flag_cerrado FROM libro_contable_cierre k JOIN libro_contable_detalle l ON l.codigo_libro = k.codigo_libro " &
                            "AND l.concepto = 'REGISTRO DE VENTAS' WHERE k.anio = EXTRACT(YEAR FROM a.fecha_documento) AND k.mes = EXTRACT(MONTH FROM a.fecha_documento) LIMIT 1), 'N') AS flag_periodo_cerrado FROM (" &
@@ -64,8 +67,13 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>Documents sold on credit, with the collections of the period to account for.</summary>
     Public Shared Function Listar_Todos_Cabecera_Credito(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(Movimientos & " AND c.codigo_forpag <> '001' AND c.flag_pos = 'N'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_cobranza") & Datos.Filtro(Filtro) &
-                           " ORDER BY a.fecha_cobranza, a.idtransaccion", "@ini", FechaIni, "@fin", FechaFin)
+        ' With what its list (ContabilizarVentasCredito) shows: the document, its person, currency and branch's cost centre, and the unticked mark.
+        Dim lista = Movimientos.Replace("SELECT a.idtransaccion,", "SELECT c.abreviado || ' ' || h.documento AS doc, p.persona, p.numero_identidad, h.fecha_documento, " &
+            "h.fecha_documento AS fecha_venta, mo.abreviado AS mon, a.importe AS importe_total, a.importe_mn AS importe_total_soles, a.importe_me AS importe_total_dolares, " &
+            "s.centro_costo, 'N' AS ok, a.idtransaccion,").Replace(" WHERE a.codigo_estado <> '05'", " LEFT JOIN persona p ON p.idpersona = h.idpersona " &
+            "LEFT JOIN moneda mo ON mo.codigo_moneda = a.codigo_moneda LEFT JOIN m_sucursales s ON s.idsucursal = h.idsucursal WHERE a.codigo_estado <> '05'")
+        Return Datos.Booleano(Datos.Tabla(lista & " AND h.codigo_forpag <> '001' AND h.flag_pos = 'N'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_cobranza") & Datos.Filtro(Filtro) &
+                           " ORDER BY a.fecha_cobranza, a.idtransaccion", "@ini", FechaIni, "@fin", FechaFin), "ok")
     End Function
 
     ''' <summary>Lines of the document, with the sales account of the product's accounting line in the plan of the document's year
@@ -90,7 +98,7 @@ Public Class Documento_Transaccion_BL
     End Function
 
     Public Shared Function ListaTodosMovimientosPorFechas(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal IdVendedor As Object) As DataTable
-        Return Datos.Tabla(Movimientos & " AND (@v = 0 OR a.idvendedor = @v OR c.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin) & " ORDER BY a.fecha",
+        Return Datos.Tabla(Movimientos & " AND (@v = 0 OR a.idvendedor = @v OR h.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin) & " ORDER BY a.fecha",
                            "@ini", FechaIni, "@fin", FechaFin, "@v", CInt(Val(If(IdVendedor, 0))))
     End Function
 
@@ -135,13 +143,16 @@ Public Class Documento_Transaccion_BL
                 "fecha_vencimiento, idpersona, tipo_persona, nombre, identidad, tipo_identidad_sunat, direccion, direccion_entrega, codigo_moneda, tipo_cambio, codigo_forpag, " &
                 "porcentaje_impuesto, importe_subtotal, importe_impuesto, importe_descuento, importe_inafecto, importe_total, porcentaje_descuento, codigo_estado, codigo_banco, cuenta_banco, " &
                 "idvendedor, documento_ref, idtransaccion_referencia, glosa, comentario, idvoucher, iddistribucion, idproyecto, numero_unico, flag_afecta_inventario, flag_consignacion, " &
-                "flag_pos, flag_enviado, usuario_creacion, maquina_creacion, idauditoria) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
+                "flag_pos, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
                 "@doc, @Fecha_Documento, @Fecha_Vencimiento, @IdPersona, @Tipo_Persona, @Nombre, @RucCliente, @Tipo_Identidad_Sunat, @Direccion, @Direccion_Entrega, @Codigo_Moneda, " &
                 "@Tipo_Cambio, @Codigo_ForPag, @Porc_Impuesto, @Importe_SubTotal, @Importe_IGV, @Importe_Descuento, @Importe_Inafecto, @Importe_Total, @Porc_Descuento, @Codigo_Estado, " &
                 "@Codigo_Banco, @Cuenta_Banco, @IdVendedor, @Documento_Referencia, @IdTransaccion_Origen, @Glosa, @Comentario, @IdVoucher, @IdDistribucion, @IdProyecto, @Numero_Unico, " &
-                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', @usuario, @maquina, @IdAuditoria)",
+                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria)",
                 Datos.DeBE(BE, "@doc", Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
             Lineas(l, BE, BEMovimientos)
+            ' The series moves on to the number used, as the POS sale's does.
+            l.Ejecutar("UPDATE documento_serie SET numero_actual = @n WHERE codigo_documento = @d AND numero_serie = @s AND COALESCE(numero_actual, 0) < @n",
+                       "@n", BE.Numero_Documento, "@d", BE.Codigo_Documento, "@s", BE.Numero_Serie)
             l.Confirmar()
         End Using
         If BE_Kardex IsNot Nothing Then
@@ -175,7 +186,8 @@ Public Class Documento_Transaccion_BL
                 "identidad = @RucCliente, direccion = @Direccion, direccion_entrega = @Direccion_Entrega, codigo_moneda = @Codigo_Moneda, tipo_cambio = @Tipo_Cambio, " &
                 "codigo_forpag = @Codigo_ForPag, porcentaje_impuesto = @Porc_Impuesto, importe_subtotal = @Importe_SubTotal, importe_impuesto = @Importe_IGV, " &
                 "importe_descuento = @Importe_Descuento, importe_inafecto = @Importe_Inafecto, importe_total = @Importe_Total, idvendedor = @IdVendedor, glosa = @Glosa, " &
-                "comentario = @Comentario, documento_ref = @Documento_Referencia, iddistribucion = @IdDistribucion, idauditoria = @IdAuditoria WHERE idtransaccion = @IdTransaccion", Datos.DeBE(BE))
+                "comentario = @Comentario, documento_ref = @Documento_Referencia, iddistribucion = @IdDistribucion, importe_percepcion = @importe_percepcion, idauditoria = @IdAuditoria " &
+                "WHERE idtransaccion = @IdTransaccion", Datos.DeBE(BE))
             Servir(l, BE.IdTransaccion, -1)
             l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)
             If BEMovimientos IsNot Nothing Then l.Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)
@@ -329,20 +341,31 @@ Public Class Documento_Transaccion_BL
         Return EstadoCuenta("a.idvendedor = @id", IdVendedor, FechaIni, FechaFin, Filtro)
     End Function
 
+    ''' <summary>The kind of sale that the statements print (CONTADO, CREDITO, PROMOCION): every credit term, and a letter of exchange (no payment form), is CREDITO.</summary>
+    Private Const FormaPagoCuenta As String = "CASE WHEN a.forma_pago IS NULL OR a.forma_pago LIKE 'CREDITO%' THEN 'CREDITO' ELSE a.forma_pago END AS forma_pago"
+
     ''' <summary>Each document of the period with each of its collections (one row per collection, or one without any).</summary>
     Private Shared Function EstadoCuenta(ByVal Quien As String, ByVal Id As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.idtransaccion, a.documento, a.fecha_documento, a.persona, a.vendedor, a.forma_pago, a.importe_total, a.estado, a.saldo, mv.fecha_cobranza, " &
+        Return Datos.Tabla("SELECT a.idtransaccion, a.documento, a.fecha_documento, a.persona, a.vendedor, " & FormaPagoCuenta & ", a.importe_total, a.estado, a.saldo, mv.fecha_cobranza, " &
             "mv.importe AS importe_acuenta, mv.documento_referencia AS recibo_cobranza FROM (" & Cartera & " AND " & Quien & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
             Datos.Filtro(Filtro) & ") a) a LEFT JOIN movimiento_documento mv ON mv.idtransaccion = a.idtransaccion AND mv.codigo_estado <> '05' ORDER BY a.fecha_documento, a.idtransaccion, mv.movimiento",
             "@id", CInt(Val(If(Id, 0))), "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
-    ''' <summary>Sales collected by the seller in the period and the commission they earn (vendedor.porc_comision).</summary>
+    ''' <summary>The seller's sales of the period per product (point of sale and wholesale; credit notes take away): units and amounts sold cash (contado),
+    ''' on credit and free (promocion), and the product's commission per unit (producto.comision).</summary>
     Public Shared Function ComisionesPorVendedorPorFechas(ByVal IdVendedor As Object, ByVal FechaIni As Date, ByVal FechaFin As Date) As DataTable
-        Return Datos.Tabla("SELECT c.idvendedor, v.vendedor, c.documento, c.fecha_documento, p.persona, mv.fecha, mv.importe, v.porc_comision, " &
-            "ROUND(mv.importe * v.porc_comision / 100, 2) AS comision FROM movimiento_documento mv JOIN cabecera_documento c ON c.idtransaccion = mv.idtransaccion " &
-            "JOIN vendedor v ON v.codigo_vendedor = c.idvendedor LEFT JOIN persona p ON p.idpersona = c.idpersona WHERE mv.codigo_estado <> '05' AND (@v = 0 OR c.idvendedor = @v) " &
-            "AND CAST(mv.fecha AS date) BETWEEN @ini AND @fin ORDER BY v.vendedor, mv.fecha", "@v", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni.Date, "@fin", FechaFin.Date)
+        Const Contado = "l.importe_total <> 0 AND COALESCE(f.nro_dias, 0) = 0", Credito = "l.importe_total <> 0 AND f.nro_dias > 0"
+        Return Datos.Tabla("SELECT l.codigo_producto, p.producto, p.codigo_unimed, u.unidad_medida, p.comision, " &
+            "SUM(CASE WHEN " & Contado & " THEN s.signo * l.cantidad ELSE 0 END) AS cantidad_contado, SUM(CASE WHEN " & Credito & " THEN s.signo * l.cantidad ELSE 0 END) AS cantidad_credito, " &
+            "SUM(s.signo * (CASE WHEN l.importe_total = 0 THEN l.cantidad ELSE 0 END + COALESCE(l.cantidad_regalo, 0))) AS cantidad_promocion, " &
+            "SUM(s.signo * (l.cantidad + COALESCE(l.cantidad_regalo, 0))) AS cantidad_total, SUM(CASE WHEN " & Contado & " THEN l.importe_total ELSE 0 END) AS importe_contado, " &
+            "SUM(CASE WHEN " & Credito & " THEN l.importe_total ELSE 0 END) AS importe_credito, CAST(0 AS numeric(18,2)) AS importe_promocion, SUM(l.importe_total) AS importe_total " &
+            "FROM cabecera_documento c JOIN (SELECT codigo_documento, CASE WHEN flag_notacredito = 'S' THEN -1 ELSE 1 END AS signo FROM documento WHERE flag_venta = 'S') s " &
+            "ON s.codigo_documento = c.codigo_documento JOIN detalle_documento l ON l.idtransaccion = c.idtransaccion LEFT JOIN forma_pago f ON f.codigo_forpag = c.codigo_forpag " &
+            "LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto LEFT JOIN unidad_medida u ON u.codigo_unimed = p.codigo_unimed WHERE c.codigo_estado <> '05' " &
+            "AND (@v = 0 OR c.idvendedor = @v) AND CAST(c.fecha_documento AS date) BETWEEN @ini AND @fin GROUP BY l.codigo_producto, p.producto, p.codigo_unimed, u.unidad_medida, p.comision " &
+            "ORDER BY p.producto", "@v", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni.Date, "@fin", FechaFin.Date)
     End Function
 
     ''' <summary>Per customer of the seller: documents, amount sold and collected in the period.</summary>
@@ -357,15 +380,18 @@ Public Class Documento_Transaccion_BL
         Return Datos.Tabla(Cartera & Datos.Filtro(Filtro) & ") a ORDER BY a.idtransaccion")
     End Function
 
+    ''' <summary>The credit notes of the period, the POS ones (flag_pos 'S', noted in the sale's flag_notacredito) with the others.</summary>
     Public Shared Function traerTiposNC(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(Cartera & " AND c.flag_notacredito = 'S'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento",
+        Return Datos.Tabla(Cartera.Replace("WHERE a.flag_pos = 'N'", "WHERE 1 = 1") & " AND (c.flag_notacredito = 'S' OR a.flag_notacredito = 'S')" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento",
                            "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
     Public Shared Function VentasFormasPago(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
-        Return Datos.Tabla("SELECT mv.codigo_forma_pagoventa, f.forma_pagoventa, c.codigo_moneda, COUNT(*) AS cantidad, SUM(mv.importe) AS importe FROM movimiento_documento mv " &
-            "JOIN cabecera_documento c ON c.idtransaccion = mv.idtransaccion LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = mv.codigo_forma_pagoventa " &
-            "WHERE mv.codigo_estado <> '05' AND CAST(mv.fecha AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) GROUP BY mv.codigo_forma_pagoventa, f.forma_pagoventa, c.codigo_moneda " &
+        Return Datos.Tabla("SELECT mv.codigo_forma_pagoventa, f.forma_pagoventa, mv.codigo_moneda, COUNT(*) AS cantidad, SUM(mv.importe) AS importe FROM (" &
+            "SELECT m.codigo_forma_pagoventa, c.codigo_moneda, m.importe, m.fecha FROM movimiento_documento m JOIN cabecera_documento c ON c.idtransaccion = m.idtransaccion WHERE m.codigo_estado <> '05' " &
+            "UNION ALL SELECT m.codigo_forma_pagoventa, m.codigo_moneda, m.importe_total, m.fecha FROM movimiento_caja_venta m JOIN cabecera_documento c ON c.idtransaccion = m.idtransaccion " &
+            "WHERE c.codigo_estado <> '05') mv LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = mv.codigo_forma_pagoventa " &
+            "WHERE CAST(mv.fecha AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) GROUP BY mv.codigo_forma_pagoventa, f.forma_pagoventa, mv.codigo_moneda " &
             "ORDER BY mv.codigo_forma_pagoventa", "@ini", Fecha(FechaIni), "@fin", Fecha(FechaFin))
     End Function
 

@@ -1,5 +1,6 @@
 ''' <summary>Sales analyses (pivot screens DM*): every line sold, with its product's brand (g), category (f), line (h), season (x) and
-''' branch (d, j) at hand, so that the screens' given filter texts apply; credit notes count negative (factor -1).</summary>
+''' branch (d, j) at hand, so that the screens' given filter texts apply; credit notes count negative (factor -1 on their quantities and
+''' cost; their amounts are stored negative).</summary>
 Public Class VentasBI_BL
 
     Friend Const Lineas As String = "SELECT a.*, g.marca, f.categoria, h.linea, x.item AS temporada, d.sucursal, d.sucursal AS punto_emision, d.idcanal, " &
@@ -9,8 +10,8 @@ Public Class VentasBI_BL
         "l.secuencia, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, p.codigo_padre, p.codigo_marca, p.codigo_categoria AS idcategoria, p.codigo_linea AS idlinea, " &
         "p.sublinea, p.coleccion, p.color, p.talla, p.origen, p.codigo_unimed AS unidad_medida, p.codigotemporada, p.codigo_barras, " &
         "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS factor, l.cantidad * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS cantidad, l.precio_unitario, " &
-        "l.porcentaje_descuento AS porc_descuento, l.importe_descuento, (l.importe_subtotal) * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_subtotal, " &
-        "l.importe_impuesto * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_impuesto, l.importe_total * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_total, " &
+        "l.porcentaje_descuento AS porc_descuento, l.importe_descuento, l.importe_subtotal, " &
+        "l.importe_impuesto, l.importe_total, " &
         "l.costo_unitario, l.cantidad * l.costo_unitario * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS costo_venta FROM detalle_documento l " &
         "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
         "LEFT JOIN persona pe ON pe.idpersona = c.idpersona WHERE c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h) a " &
@@ -21,10 +22,10 @@ Public Class VentasBI_BL
 
     ''' <summary>The lines between the dates: Filtro is given SQL over the aliases a, g, f, h, x, d, j; IdPersona (not 0) one customer;
     ''' Filtro2 given SQL over the row (T1: departamento, provincia, distrito, zona, TXD ...; FECHA, venta_neta_actual and costo_venta_txd
-    ''' are the day, the net sale and its cost under the names of the B2B pivot).</summary>
+    ''' are the day, the net sale and its cost under the names of the B2B pivot, costo_venta2_q that net cost as DMVentas names it).</summary>
     Friend Shared Function Ventas(Desde As Object, Hasta As Object, Filtro As Object, IdPersona As Integer, Filtro2 As Object) As DataTable
         Return Datos.Tabla("SELECT * FROM (SELECT v.*, CAST(NULL AS varchar(100)) AS departamento, CAST(NULL AS varchar(100)) AS provincia, CAST(NULL AS varchar(100)) AS zona, " &
-                           "v.sucursal AS TXD, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
+                           "v.sucursal AS TXD, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd, v.costo_venta AS costo_venta2_q FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
                            " ORDER BY T1.fecha_documento, T1.idtransaccion, T1.secuencia", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1), "@p", IdPersona)
     End Function
 

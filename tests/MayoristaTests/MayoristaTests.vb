@@ -31,6 +31,25 @@ Public Class MayoristaTests
     End Function
 
     <Fact>
+    Public Sub Factura_con_el_numero_que_ofrece_su_serie_la_mueve_al_siguiente()
+        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today, .IdPersona = 3,
+            .Codigo_Moneda = "01", .Codigo_ForPag = "001", .Porc_Impuesto = 18, .Importe_Total = 118}
+        BE.Numero_Documento = Documento_Serie_BL.traerSerie("001", 1, 0).NumeroActual + 1
+        Assert.True(Documento_Transaccion_BL.Nuevo(BE) > 0)
+        Assert.Equal(BE.Numero_Documento, Documento_Serie_BL.traerSerie("001", 1, 0).NumeroActual)
+    End Sub
+
+    <Fact>
+    Public Sub Comprobante_de_percepcion_se_guarda_con_su_importe_y_se_lista()
+        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "040", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 3, .Codigo_Moneda = "01",
+            .flag_percepcion = "S", .importe_percepcion = 2.36D}
+        Dim id = Documento_Transaccion_BL.Nuevo(BE)
+        Dim fila = Documento_Transaccion_BL.Listar_Todos_Cabecera(Today, Today, "c.flag_percepcion='S'").Select("idtransaccion = " & id).Single()
+        Assert.Equal("S", fila("flag_percepcion"))
+        Assert.Equal(2.36D, CDec(fila("importe_percepcion")))
+    End Sub
+
+    <Fact>
     Public Sub Pedido_se_registra_se_envia_a_aprobar_se_aprueba_y_se_anula()
         Dim BL As New Pedidos_BL, BE = Pedido()
         Dim filtro = "a.idpedido = " & BE.IDPEDIDO
@@ -71,15 +90,41 @@ Public Class MayoristaTests
         Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 1, .Idzona = 1, .Observacion = "RUTA PRUEBA"})
         Assert.False(OrdenDistribucion_BL.aprobacionLogisticaOD(od))
         Assert.True(OrdenDistribucion_BL.activarOD(od))
+        ' The liquidation screens (101, 114) pick the seller's orders in state 06.
+        Assert.Equal("06", OrdenDistribucion_BL.listaCabecerasPorFecha(Today, Today, 1).Select("iddistribucion = " & od)(0)("codigo_estado"))
         Dim guia As New Kardex_BE With {.IdAlmacen = 2, .IdMovimiento = 2, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .IdPersona = 3,
             .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 5}})}
         Dim idk = Kardex_BL.Nuevo(guia, Nothing, Nothing, Nothing, Nothing)
         Dim antes = New DespachoDistribucion_BL().Llenar11(Today, Today)
         Assert.True(OrdenDistribucion_BL.actualizaKardexConNuevaOD(0, od, idk, "N"))
         Assert.Equal(idk, CInt(OrdenDistribucion_BL.obtenerDetalle(od).Rows(0)("idkardex")))
+        ' Análisis de Distribución filters the orders' guides by date as a.fecha between 'yyyyMMdd' and 'yyyyMMdd'.
+        Dim dia = Today.ToString("yyyyMMdd")
+        Dim salida = Kardex_BL.analisisLiquidacionPorOD(0, " a.fecha between  '" & dia & "' and '" & dia & "'").Select("iddistribucion = " & od)
+        Assert.Equal({"1. SALIDA", "5"}, {CStr(salida(0)("tipo_movimiento")), CDec(salida(0)("cantidad")).ToString("0")})
         Assert.True(OrdenDistribucion_BL.aprobacionLogisticaOD(od))
         Assert.Equal(antes + 5D, New DespachoDistribucion_BL().Llenar11(Today, Today))
         Assert.False(OrdenDistribucion_BL.anular(od, 0))
+    End Sub
+
+    ''' <summary>A letter of exchange of 118 to the business customer 15 (it has no payment form); its id.</summary>
+    Private Shared Function Letra() As Integer
+        Return Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "035", .Numero_Serie = 1, .Fecha_Documento = Today,
+            .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 15, .Codigo_Moneda = "01", .Importe_Total = 118})
+    End Function
+
+    <Fact>
+    Public Sub Cuenta_corriente_del_cliente_da_sus_letras_a_credito()
+        Dim id = Letra()
+        Assert.Equal("CREDITO", Documento_Transaccion_BL.estadoCuentaPorPersona(15, Today, Today, "").Select("idtransaccion = " & id)(0)("forma_pago"))
+    End Sub
+
+    <Fact>
+    Public Sub Resumen_de_ventas_no_cuenta_las_letras()
+        Assert.True(Letra() > 0)
+        Dim ventas = resumenVentaBL.listaVentasPorFecha(Today, Today, 1, 0)
+        Assert.True(ventas.Rows.Count > 0)
+        Assert.Empty(ventas.Select("abreviado = 'LET'"))
     End Sub
 
     <Fact>
@@ -92,6 +137,15 @@ Public Class MayoristaTests
         Assert.Equal(3D, CDec(Comodato_BL.liquidacionComodato(od).Rows(0)("cantidad")))
         Assert.True(Comodato_BL.anular(id, 0))
         Assert.Equal(0, Comodato_BL.liquidacionComodato(od).Rows.Count)
+    End Sub
+
+    ''' <summary>Loans saved one after another, each with the number ComodatoEdit proposes (the series' numero_actual + 1), take consecutive numbers.</summary>
+    <Fact>
+    Public Sub Comodatos_seguidos_toman_numeros_seguidos_de_la_serie()
+        Dim nuevo = Function() Comodato_BL.traerCabeceraPorID(Comodato_BL.nuevo(New Comodato_BE With {.Codigo_documento = "033", .Serie = 1, .Idpersona = 15, .Idvendedor = 1,
+            .Fecha_emision = Today, .Numero_documento = Documento_Serie_BL.traerSerie("033", 1, 0).NumeroActual + 1})).Numero_documento
+        Dim primero = nuevo()
+        Assert.Equal(primero + 1, nuevo())
     End Sub
 
     <Fact>

@@ -17,6 +17,8 @@ Public Class PuntosSeparacionesTests
         DocumentoVenta_BL.NuevoComercial(Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10)), Nothing, Nothing, Nothing, Nothing, Nothing, False, Nothing,
                                          New Puntos_Chic_BE With {.idtarjeta = idtarjeta, .porcentaje = "0.05", .puntos_consumidos = "2"})
         Assert.Equal(antes + 3D, saldo())
+        ' The points earned today fall due within the year: listed among those due between 300 and 400 days.
+        Assert.Single(BL.puntosVencidos("a.idtarjeta = " & idtarjeta & " AND datediff(dd, GETDATE(), a.vence) between 300 and 400").Rows)
         Assert.ThrowsAny(Of Exception)(Function() DocumentoVenta_BL.NuevoComercial(Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10)), Nothing, Nothing, Nothing, Nothing,
                                        Nothing, False, Nothing, New Puntos_Chic_BE With {.idtarjeta = idtarjeta, .puntos_consumidos = CStr(antes + 4)}))
         Assert.Equal(antes + 3D, saldo())
@@ -30,6 +32,8 @@ Public Class PuntosSeparacionesTests
         Dim id = BL.nuevo(BE)
         Assert.Equal("SEPARACION PRUEBA", BL.traerSeparacionPoriD(id).GLOSA)
         Assert.Equal(3D, CDec(BL.traerDetalleSeparacionesPorID(id).Rows(0)("por_atender")))
+        ' The screen checks the quantities against the stock of the separation's warehouse (disponible).
+        Assert.Equal(Kardex_BL.buscarStock(Venta.Producto, 1), CDec(BL.traerDetalleSeparacionesPorID(id).Rows(0)("disponible")))
         Dim devolver As New Kardex_BE With {.Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Idseparacion = id, .Codigo_Producto = Venta.Producto, .Cantidad = 4}}}
         Assert.False(BL.devolucion(devolver))
         devolver.Detalles(0).Cantidad = 3
