@@ -62,6 +62,25 @@ Public Class PantallasDistribucionTests
     End Sub
 
     <Fact>
+    Public Sub Comisiones_da_la_comision_del_vendedor_por_sus_ventas_al_contado()
+        Dim BE = Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10))
+        BE.Idvendedor = 3
+        DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+        Using pantalla As New Comisiones
+            pantalla.Show()
+            Ctl(pantalla, "deDesde").EditValue = Today
+            Ctl(pantalla, "deHasta").EditValue = Today
+            Ctl(pantalla, "cboVendedor").Codigo = "3"
+            pantalla.hilo_inicio()
+            pantalla.hilo_fin()
+            ' The demo jeans pay 2 a unit sold cash (producto.comision).
+            Dim unidades = CDec(Documento_Transaccion_BL.ComisionesPorVendedorPorFechas(3, Today, Today).Compute("SUM(cantidad_contado)", "comision = 2"))
+            Assert.Equal(unidades * 2D, CDec(Ctl(pantalla, "txtComisionVentaContado").EditValue))
+            Assert.True(unidades > 0D)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Analisis_de_distribucion_lista_las_guias_de_las_ordenes()
         Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA ANALISIS"})
         OrdenDistribucion_BL.activarOD(od)
