@@ -27,8 +27,8 @@ CREATE TABLE IF NOT EXISTS mb_demo.documentos_recepcion_detalle (
 INSERT INTO mb_demo.documentos_recepcion_cabecera (idpersona, tipo_persona, codigo_documento, documento, fecha_emision, fecha_vencimiento, fecha_recepcion, codigo_forpag,
     codigo_moneda, tipo_cambio, glosa, valor_venta_soles, valor_venta_dolares, igv_soles, igv_dolares, total_soles, total_dolares, neto_pagar_soles, neto_pagar_dolares, porcentaje_igv)
     VALUES (2, 2, '001', 'F001-000100', '2026-12-01', '2026-12-31', '2026-12-02', '003', '01', 3.75, 'SERVICIO DE MANTENIMIENTO', 100, 26.67, 18, 4.80, 118, 31.47, 118, 31.47, 18);
-INSERT INTO mb_demo.documentos_recepcion_detalle (codigo_recepcion, secuencia, cantidad, pu_soles, pu_dolares, importe_soles, importe_dolares, glosa, cuenta, dh)
-    SELECT codigo_recepcion, 1, 1, 100, 26.67, 100, 26.67, 'SERVICIO DE MANTENIMIENTO', '6361', 'D' FROM mb_demo.documentos_recepcion_cabecera WHERE documento = 'F001-000100';
+INSERT INTO mb_demo.documentos_recepcion_detalle (codigo_recepcion, secuencia, cantidad, pu_soles, pu_dolares, importe_soles, importe_dolares, glosa, cuenta, partida, centro_costo, dh, tipo_calculo)
+    SELECT codigo_recepcion, 1, 1, 100, 26.67, 100, 26.67, 'SERVICIO DE MANTENIMIENTO', '6361', 'E002', '', 'D', '1' FROM mb_demo.documentos_recepcion_cabecera WHERE documento = 'F001-000100';
 CREATE TABLE IF NOT EXISTS mb_demo.documento_recepcion_programacion (
     codigo_programacion varchar(20) PRIMARY KEY, fecha_emision timestamp DEFAULT CURRENT_TIMESTAMP, fecha_pago timestamp, fecha_entrega timestamp, glosa varchar(500),
     idproyecto int DEFAULT 0, numeracion_proyecto varchar(30), flag_enviado varchar(1) DEFAULT 'N', flag_aprobado varchar(1) DEFAULT 'N', obs_aprobado varchar(500),

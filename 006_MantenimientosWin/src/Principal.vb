@@ -125,6 +125,8 @@ Public Class Principal
                 pantalla.IdPlanContable = Plan_Contable_BL.traerIDPlanContablePorEmpresaPorAnio()
                 pantalla.Anio = Now.Year
                 Return Elegir(pantalla, Busqueda.CentrosCosto, False)
+            Case "Tran_Cuenta_Partida_Concepto"
+                pantalla.Anio = Now.Year
             Case "VentaTortevexDet"
                 pantalla.fecha = Now.ToShortDateString()
                 pantalla.idsucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))

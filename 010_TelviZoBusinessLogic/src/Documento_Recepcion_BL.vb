@@ -26,7 +26,9 @@ Public Class Documento_Recepcion_BL
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.codigo_recepcion, a.idpersona, p.persona, a.codigo_documento, b.abreviado || ' ' || a.documento AS doc, a.documento, a.fecha_emision, a.fecha_recepcion, " &
                            "a.fecha_vencimiento, a.codigo_moneda, m.moneda, m.abreviado AS mon, a.tipo_cambio, a.total_soles, a.total_dolares, a.neto_pagar_soles, a.neto_pagar_dolares, a.detraccion_soles, " &
-                           "a.detraccion_dolares, a.fondo_garantia_soles, a.fondo_garantia_dolares, a.glosa, a.flag_programado, a.flag_procesado, a.flag_rechazado, a.flag_cancelado, a.flag_anulado, " &
+                           "a.detraccion_dolares, a.fondo_garantia_soles, a.fondo_garantia_dolares, a.glosa, " &
+                           "COALESCE(a.flag_programado, 'N') AS flag_programado, COALESCE(a.flag_procesado, 'N') AS flag_procesado, COALESCE(a.flag_rechazado, 'N') AS flag_rechazado, " &
+                           "COALESCE(a.flag_cancelado, 'N') AS flag_cancelado, COALESCE(a.flag_anulado, 'N') AS flag_anulado, " &
                            "a.obs_rechazado, a.obs_procesado, b.flag_rph, b.flag_notacredito, a.codigo_programacion, a.idproyecto, a.codigo_estado, e.estado, a.idauditoria, CAST(0 AS boolean) AS ok " &
                            "FROM documentos_recepcion_cabecera a LEFT JOIN documento b ON b.codigo_documento = a.codigo_documento LEFT JOIN persona p ON p.idpersona = a.idpersona " &
                            "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1" &
@@ -34,8 +36,15 @@ Public Class Documento_Recepcion_BL
                            "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
+    ''' <summary>The lines, with their amounts in the document's currency as the receiving screens show and edit them (importe, no_afecto,
+    ''' pu, impuesto at the document's IGV rate on the taxed part, total).</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal Codigo_Recepcion As Object) As DataTable
-        Return Datos.Tabla("SELECT d.*, d.partida AS partida_nombre FROM documentos_recepcion_detalle d WHERE d.codigo_recepcion = @id ORDER BY d.secuencia", "@id", FilasCompras.Id(Codigo_Recepcion))
+        Return Datos.Tabla("SELECT x.*, x.importe + x.impuesto + x.no_afecto AS total FROM (SELECT d.*, d.partida AS partida_nombre, " &
+            "CASE WHEN c.codigo_moneda = '02' THEN d.importe_dolares ELSE d.importe_soles END AS importe, " &
+            "CASE WHEN c.codigo_moneda = '02' THEN d.no_afecto_dolares ELSE d.no_afecto_soles END AS no_afecto, CASE WHEN c.codigo_moneda = '02' THEN d.pu_dolares ELSE d.pu_soles END AS pu, " &
+            "ROUND(CASE WHEN c.codigo_moneda = '02' THEN d.importe_dolares ELSE d.importe_soles END * COALESCE(c.porcentaje_igv, 0) / 100, 2) AS impuesto, " &
+            "CAST('N' AS varchar(1)) AS flag_detraccion, 0 AS idcentrogestion FROM documentos_recepcion_detalle d " &
+            "JOIN documentos_recepcion_cabecera c ON c.codigo_recepcion = d.codigo_recepcion WHERE d.codigo_recepcion = @id) x ORDER BY x.secuencia", "@id", FilasCompras.Id(Codigo_Recepcion))
     End Function
 
     ''' <summary>The reception filled; an empty entity when none.</summary>

@@ -20,6 +20,8 @@ Public Class RecepcionTests
         Assert.Equal("FAC " & numero, fila("doc"))
         Assert.Equal(118D, CDec(fila("neto_pagar_soles")))
         Assert.Equal("6361", Documento_Recepcion_BL.Listar_Todos_Detalles(id).Rows(0)("cuenta"))
+        Assert.Equal(100D, CDec(Documento_Recepcion_BL.Listar_Todos_Detalles(id).Rows(0)("importe")))
+        Assert.Equal("N", fila("flag_procesado"))
         Assert.Equal("PROVEEDOR DEMO S.A.C.", fila("persona"))
         ' A new schedule takes the unscheduled receptions its screen lists (codigo_programacion '0').
         Dim codigo = Documento_Recepcion_Programacion_BL.Nuevo(New Documento_Recepcion_Programacion_BE With {.Fecha_Pago = Today, .Glosa = "PAGOS"},
