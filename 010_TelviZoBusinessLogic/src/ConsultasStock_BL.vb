@@ -90,13 +90,16 @@ Public Class ConsultasStock_BL
                            "@e", Kardex_BL.Id(IdEmpresa), "@p", If(Texto(Codigo_Producto) = "", "*", Texto(Codigo_Producto)))
     End Function
 
-    ''' <summary>Movements of the products in the dates with the running balance (opening balance included) and average cost.</summary>
+    ''' <summary>Movements of the products in the dates with the running balance (opening balance included), the unit cost of each entry and the average cost.</summary>
     Private Shared Function Movimientos(Desde As Date, Hasta As Date, IdAlmacen As Object, Codigo_Producto As String, Moneda As Object) As DataTable
         Dim costo = If(Texto(Moneda) = "002", "d.costo_movimientod", "d.costo_movimiento")
         Return Datos.Tabla("SELECT * FROM (SELECT k.fecha, k.idkardex, d.secuencia, al.almacen, m.movimiento_almacen, k.codigo_documento, " &
             "CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS guia, k.glosa, k.nombre AS razon_social, d.codigo_producto AS Codigo, " &
             "p.producto AS Producto, CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS Ingresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS Salidas, " &
             "SUM(" & Signo & ") OVER (PARTITION BY k.idalmacen, d.codigo_producto ORDER BY k.fecha, k.idkardex, d.secuencia) AS saldo, " & costo & " / NULLIF(d.cantidad, 0) AS Costo, " &
+            "CASE WHEN k.tipo_movimiento = 'E' THEN " & costo & " / NULLIF(d.cantidad, 0) END AS COSTO_COMPRA_UNITARIO, SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -" & costo & " ELSE " & costo & " END) " &
+            "OVER (PARTITION BY k.idalmacen, d.codigo_producto ORDER BY k.fecha, k.idkardex, d.secuencia) / NULLIF(SUM(" & Signo & ") OVER (PARTITION BY k.idalmacen, d.codigo_producto " &
+            "ORDER BY k.fecha, k.idkardex, d.secuencia), 0) AS precio_promedio, " &
             "CASE WHEN k.tipo_movimiento = 'E' THEN " & costo & " ELSE 0 END AS cIngresos, CASE WHEN k.tipo_movimiento = 'S' THEN " & costo & " ELSE 0 END AS cSalidas, " &
             "k.idorden AS OC, k.idot AS OT, k.codigo_documento_factura || ' ' || COALESCE(k.numero_documento_factura, '') AS DocTributo, k.idtransaccion AS DocVenta, " &
             "ao.almacen AS AlmOrigen, ad.almacen AS AlmTrans FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN almacen al ON al.idalmacen = k.idalmacen " &
@@ -172,13 +175,25 @@ Public Class ConsultasStock_BL
                            "LEFT JOIN producto p ON p.codigo_producto = x.codigo_producto WHERE x.idcruce = @id ORDER BY x.codigo_producto", "@id", Kardex_BL.Id(IdCruce))
     End Function
 
-    ''' <summary>Current stock of the warehouse with each product's price in the price list (lista_precio_detalle of the products area).</summary>
+    ''' <summary>Current stock of the warehouse with each product's price in the price list (lista_precio_detalle of the products area): the list,
+    ''' price type, price, discount and offer of the product's own code, else of its parent product (lists are priced on the parent).</summary>
     Public Shared Function stockConListaPrecios(ByVal IdAlmacen As Object, ByVal IdLista As Object) As DataTable
         Dim dt = Saldos(IdAlmacen, Nothing, Nothing, Nothing, Nothing, Nothing, Today, "N", True)
-        dt.Columns.Add("precio", GetType(Decimal))
+        For Each c In {"lista", "tipo_precio"}
+            If Not dt.Columns.Contains(c) Then dt.Columns.Add(c, GetType(String))
+        Next
+        For Each c In {"precio", "porc_descuento", "precio_oferta"}
+            If Not dt.Columns.Contains(c) Then dt.Columns.Add(c, GetType(Decimal))
+        Next
         For Each r As DataRow In dt.Rows
-            r("precio") = CDec(Val(If(Datos.Escalar("SELECT precio FROM lista_precio_detalle WHERE idlista = @l AND codigo_producto = @p", "@l", Kardex_BL.Id(IdLista),
-                                                   "@p", r("codigo_producto").ToString()), 0)))
+            Dim p = Datos.Tabla("SELECT l.lista, t.descripcion AS tipo_precio, d.precio, d.porc_descuento, d.precio_oferta FROM lista_precio_detalle d " &
+                                "JOIN lista_precio l ON l.idlista = d.idlista LEFT JOIN tipo_precio t ON t.idprecio = d.idprecio JOIN producto x ON x.codigo_producto = CAST(@p AS varchar(50)) " &
+                                "WHERE d.idlista = @l AND d.codigo_producto IN (x.codigo_producto, x.codigo_padre) " &
+                                "ORDER BY CASE WHEN d.codigo_producto = x.codigo_producto THEN 0 ELSE 1 END, d.idprecio LIMIT 1", "@l", Kardex_BL.Id(IdLista), "@p", r("codigo_producto").ToString())
+            If p.Rows.Count = 0 Then r("precio") = 0D : Continue For
+            For Each c As DataColumn In p.Columns
+                r(c.ColumnName) = p.Rows(0)(c)
+            Next
         Next
         Return dt
     End Function

@@ -1,4 +1,4 @@
-Imports System.Reflection
+﻿Imports System.Reflection
 Imports System.Windows.Forms
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid.Views.Grid
@@ -194,6 +194,122 @@ Public Class PantallasDevExpressTests
             Application.DoEvents()
             Assert.IsType(Of DataTable)(DirectCast(Ctl(pantalla, "GridControl1"), DevExpress.XtraGrid.GridControl).DataSource)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaFaseNuevaSeGrabaConElResponsableDeSuFilaNueva()
+        Dim nombre = "FASE DX " & (Now.Ticks Mod 1000000000)
+        Dim responsable = CInt(Ejecutar("SELECT MAX(idresponsable) FROM fase_responsable")), fase = Ejecutar("SELECT idfase FROM fase_responsable WHERE idresponsable = @r", "@r", responsable)
+        Try
+            Using pantalla As New Man_fase_Edit
+                pantalla.Id_Registro = 0
+                pantalla.Show()
+                Ctl(pantalla, "txtDesc").EditValue = nombre
+                Ctl(pantalla, "TxtOrden").EditValue = 9
+                Dim filas = Tabla(Ctl(pantalla, "GridControl1"))
+                filas.Rows(0).Cells(0).Value = responsable.ToString()   ' the responsable chosen in the new-item row
+                Application.DoEvents()
+                filas.CurrentCell = filas.Rows(filas.RowCount - 1).Cells(0)   ' the user moves on: the row is posted
+                Application.DoEvents()
+                pantalla.Grabar()
+            End Using
+            Assert.Equal(nombre, Ejecutar("SELECT f.fase FROM fase f JOIN fase_responsable r ON r.idfase = f.idfase WHERE r.idresponsable = @r", "@r", responsable))
+        Finally
+            Ejecutar("UPDATE fase_responsable SET idfase = @f WHERE idresponsable = @r", "@f", fase, "@r", responsable)
+            Ejecutar("DELETE FROM fase WHERE fase = @n", "@n", nombre)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElRolDePedidoSeEditaSoloEnElDiaDeLaListaBlanca()
+        Dim martes = New Date(2024, 1, 2)   ' a Tuesday, white-listed for week 1
+        Dim id = Ejecutar("INSERT INTO reposicion_lista_blanca (periodo, fecha, semana, glosa) VALUES (2024, @f, 1, 'ROL DX') RETURNING idlista_blanca", "@f", martes)
+        Try
+            Using pantalla As New Transferencias_Parametro
+                pantalla.Show()
+                DirectCast(Ctl(pantalla, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = Ctl(pantalla, "RolPedido")
+                Application.DoEvents()
+                Dim rol = Tabla(Ctl(pantalla, "gcRolPedido"))
+                rol.Refresh()   ' painted: the white-listed day is opened to editing
+                Dim dia = Function(nombre As String) rol.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.HeaderText = nombre).Index
+                rol.CurrentCell = rol.Rows(0).Cells(dia("Martes"))   ' the user clicks week 1's Tuesday
+                Assert.True(rol.BeginEdit(True))
+                rol.CancelEdit()
+                rol.CurrentCell = rol.Rows(0).Cells(dia("Lunes"))
+                Assert.False(rol.BeginEdit(True))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM reposicion_lista_blanca WHERE idlista_blanca = @i", "@i", id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ImportarReposicionesMuestraSuBarraDeEstadoAbajo()
+        Using pantalla As New ReposicionesImportar2
+            pantalla.Show()
+            Application.DoEvents()
+            ' its status bar names the top side; the group box at (-28, 3) covered it there
+            Dim abajo As Control = Ctl(pantalla, "barDockControlBottom")
+            Assert.Contains(DirectCast(Ctl(pantalla, "btnProcesar"), BarItem).Caption,
+                            abajo.Controls.OfType(Of ToolStrip)().SelectMany(Function(t) t.Items.Cast(Of ToolStripItem)()).Select(Function(i) i.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnTipoDeTarjetaSeGrabaConSuColorComoEntero()
+        Dim nombre = "TARJETA DX " & (Now.Ticks Mod 100000)
+        Try
+            Using pantalla As New TipoTarjetaEdit
+                pantalla.Show()
+                Ctl(pantalla, "txtTarjeta").EditValue = nombre
+                Ctl(pantalla, "txtImporte").EditValue = 5000D
+                Ctl(pantalla, "txtPorcentaje").EditValue = 10D
+                pantalla.guardar()   ' no colour chosen: the designer's Color.Empty
+            End Using
+            Assert.Equal(0, CInt(Ejecutar("SELECT color FROM tarjeta_tipo WHERE nombre = @n", "@n", nombre)))
+        Finally
+            Ejecutar("DELETE FROM tarjeta_tipo WHERE nombre = @n", "@n", nombre)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NuevoProductoMuestraElNombreDeCadaTipo()
+        Using pantalla As New NuevoProducto
+            pantalla.Show()
+            Application.DoEvents()
+            Dim caja = DirectCast(Ctl(pantalla, "rgProductos"), Control).Controls(0)
+            Dim tipos = caja.Controls.OfType(Of RadioButton)().ToList()
+            Assert.Equal({"Producto Terminado Padre/Hijo", "Producto Terminado - Solo Padre", "Telas", "Avios", "Otros"}, tipos.Select(Function(r) r.Text))
+            ' each caption (15 pt bold) has the height of its line, inside the chooser
+            Assert.All(tipos, Sub(r) Assert.True(r.Height >= r.Font.Height AndAlso r.Bottom <= caja.ClientSize.Height))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaSolicitudMarcadaSeRecepcionaConElBotonDeLaBarra()
+        Dim BE As New Compra_Solicitud_BE With {.Fecha_Solicitud = Today, .Fecha_entrega = Today.AddDays(3), .Codigo_moneda = "01", .Tipo_cambio = 3.5D,
+                                                .Titulo_uso = "RECEPCION DX", .Codigo_Estado = "03"}
+        BE.Detalles = New List(Of Compra_Solicitud_BE.DetalleBE) From {New Compra_Solicitud_BE.DetalleBE With {.Codigo_Producto = "P" & Now.Ticks, .Descripcion_Articulo = "PAPEL",
+                      .IdAlmacen = 1, .Cantidad_Solicitada = 1, .Codigo_UniMed = "01", .Importe_total = 10}}
+        Dim id = TelviZo.BusinessLogic.Compra_Solicitud_BL.Nuevo(BE, Nothing)
+        TelviZo.BusinessLogic.Compra_Solicitud_BL.envioAprobacion(id, "ADMIN")
+        TelviZo.BusinessLogic.Compra_Solicitud_BL.aprobarSC(id, TelviZo.BusinessLogic.Compra_Solicitud_BL.aprobacionesPedientesPorUsuario("ADMIN").Select("idsolicitud=" & id)(0)("idauditoria"))
+        Using pantalla As New SolicitudesRecepcion
+            pantalla.Show()
+            Dim trabajo = DirectCast(Ctl(pantalla, "BackgroundWorker1"), System.ComponentModel.BackgroundWorker), limite = Now.AddSeconds(60)
+            Do While (trabajo.IsBusy OrElse DirectCast(Ctl(pantalla, "gcCabecera"), DevExpress.XtraGrid.GridControl).DataSource Is Nothing) AndAlso Now < limite
+                Application.DoEvents()
+            Loop
+            Dim vista = DirectCast(Ctl(pantalla, "gvCabecera"), GridView), pendientes = Tabla(Ctl(pantalla, "gcCabecera"))
+            Dim fila = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idsolicitud")) = id)
+            ' the user ticks the request's check (Mono toggles it in edit mode) and then clicks the bar's Recepcionar
+            pendientes.CurrentCell = pendientes.Rows(fila).Cells(pendientes.Columns.OfType(Of DataGridViewCheckBoxColumn)().First().Index)
+            pendientes.BeginEdit(True)
+            DirectCast(pendientes.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+            GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pendientes, {New DataGridViewCellEventArgs(pendientes.CurrentCell.ColumnIndex, fila)})
+            DirectCast(Ctl(pantalla, "btnRecepcionar"), BarItem).PerformClick()
+        End Using
+        Assert.Equal("S", Ejecutar("SELECT flag_recepcionado FROM compras_solicitud_cabecera WHERE idsolicitud = @i", "@i", id))
     End Sub
 
 End Class
