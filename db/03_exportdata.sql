@@ -1,10 +1,10 @@
 -- Catalog torberio_faro: the tables that 006's ExportData screen reads and writes with its own SQL
 -- (the export kinds, the statements to export per kind, the stores and the log of files sent).
 CREATE TABLE torberio_faro.EXPORT_DATA_TIPO (
-  TIPO varchar(1) PRIMARY KEY, ABREVIATURA varchar(50), ESTADO varchar(1) DEFAULT 'S'
+  TIPO varchar(50) PRIMARY KEY, ABREVIATURA varchar(1), ESTADO varchar(1) DEFAULT 'S'
 );
 INSERT INTO torberio_faro.EXPORT_DATA_TIPO (TIPO, ABREVIATURA, ESTADO) VALUES
-  ('A', 'APERTURA', 'S'), ('D', 'DIARIO', 'S'), ('T', 'TIPO_CAMBIO', 'S'), ('M', 'MOTORES', 'S');
+  ('APERTURA', 'A', 'S'), ('DIARIO', 'D', 'S'), ('TIPO_CAMBIO', 'T', 'S'), ('MOTORES', 'M', 'S');
 
 -- SENTENCIA is run as it is (with @idSucursal replaced) and its rows written to TABLA.txt.
 CREATE TABLE torberio_faro.EXPORT_DATA_TABLAS (
