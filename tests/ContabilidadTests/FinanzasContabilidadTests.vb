@@ -48,6 +48,8 @@ Public Class FinanzasContabilidadTests
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
             .Precio_Unitario = 567.7D, .Importe_Total = 567.7D}})}
         Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        ' Posting the sale (ContabilizarVentas) copies both currencies of the document into the voucher.
+        Assert.Equal(151.39D, Math.Round(CDec(Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("importe_total_dolares")), 2))
         Dim Pago = Function(moneda As String, importe As Decimal) New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = "001", .Codigo_Moneda = moneda,
             .Tipo_Cambio = 3.75D, .Importe_Total = importe, .Fecha = Today, .Flag_NC_Otro_Pos = "N"}
         Dim BE As New Documento_Caja_BE With {.Codigo_Movimiento_Caja = doc.IdTransaccion, .Movimientos = New List(Of Documento_Caja_BE.MovimientoBE) From {Pago("01", 300D), Pago("02", 40D)}}
