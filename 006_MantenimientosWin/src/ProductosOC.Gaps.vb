@@ -41,19 +41,12 @@ Partial Public Class ProductosOC
                 TBDet.Columns.Add("ok", GetType(Boolean))
                 TBDet.Columns.Add("recepcionar", GetType(Decimal))
                 TBDet.Columns.Add("porRecepcionar", GetType(Decimal))
-                ' The entry (ingresoAlmacen) reads the order's supplier and tax with each line; bottles are counted only by
+                ' The entry (ingresoAlmacen) reads the order's supplier and tax with each line (from the lines' query); bottles are counted only by
                 ' the credentials that sell in boxes and bottles.
-                Dim orden = Compra_Orden_BL.Obtener_Cabecera(CInt(Val(gvCabecera.GetFocusedRowCellValue("idorden") & "")))
-                TBDet.Columns.Add("idpersona", GetType(Integer))
-                TBDet.Columns.Add("incluye_impuesto", GetType(String))
-                TBDet.Columns.Add("porc_impuesto", GetType(Decimal))
                 For Each c In {"tolerancia_ingreso", "botellasOC", "atendidoBotellas", "recepcionarBotellas", "porRecepcionarBotellas"}
                     TBDet.Columns.Add(c, GetType(Decimal)).DefaultValue = 0D
                 Next
                 For Each row As DataRow In TBDet.Rows
-                    row("idpersona") = orden.IdPersona
-                    row("incluye_impuesto") = If(orden.Incluye_Impuesto, "N")
-                    row("porc_impuesto") = orden.Porc_Impuesto
                     For Each c In {"tolerancia_ingreso", "botellasOC", "atendidoBotellas", "recepcionarBotellas", "porRecepcionarBotellas"}
                         row(c) = 0D
                     Next

@@ -42,7 +42,7 @@ Partial Public Class ProductosOC_Ventas
 
             BE = New Kardex_BE
             Dim frm As DetalleIngresoOC = New DetalleIngresoOC
-            frm.Idalmacen = BE.IdAlmacen
+            frm.Idalmacen = TBDet.Select("ok='" & True & "'")(0)("idalmacen")
             frm.ShowDialog()
             If frm.Tag = "1" Then
                 BE.Codigo_Documento_Factura = frm.Codigo_documento

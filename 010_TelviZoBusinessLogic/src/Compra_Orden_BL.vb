@@ -69,7 +69,7 @@ Public Class Compra_Orden_BL
     End Function
 
     Public Shared Function Listar_Todos_Detalles(ByVal IdOrden As Object) As DataTable
-        Return Datos.Tabla("SELECT c.*, o.numero_orden, o.tipo_cambio FROM (" & Detalle & " WHERE b.idorden = @id) c JOIN compras_orden_cabecera o ON o.idorden = c.idorden ORDER BY c.secuencia", "@id", FilasCompras.Id(IdOrden))
+        Return Datos.Tabla("SELECT c.*, o.numero_orden, o.tipo_cambio, o.idpersona, COALESCE(o.incluye_impuesto, 'N') AS incluye_impuesto, o.porc_impuesto FROM (" & Detalle & " WHERE b.idorden = @id) c JOIN compras_orden_cabecera o ON o.idorden = c.idorden ORDER BY c.secuencia", "@id", FilasCompras.Id(IdOrden))
     End Function
 
     ''' <summary>Lines of the order with that number; Filtro is given SQL over b (the header).</summary>

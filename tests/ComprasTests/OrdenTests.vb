@@ -20,6 +20,8 @@ Public Class OrdenTests
         Dim sc = SolicitudTests.Registrar(producto)
         Dim id = Orden(sc, producto)
         Dim TB = Compra_Orden_BL.Listar_Todos_Detalles(id)
+        ' The entry from the order (ProductosOC_Ventas) takes the supplier from each line.
+        Assert.Equal(2, CInt(TB.Rows(0)("idpersona")))
         Assert.True(Compra_Solicitud_BL.cambiaEstadoItemSC(TB))
         Assert.True(Compra_Solicitud_BL.actualizaEstadoSC(sc))
         Assert.Equal("36", Compra_Solicitud_BL.Obtener_Cabecera(sc).Codigo_Estado)
