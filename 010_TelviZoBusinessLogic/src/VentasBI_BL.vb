@@ -36,8 +36,13 @@ Public Class VentasBI_BL
         Return Ventas(Desde, Hasta, Filtro, IdPersona, Filtro2)
     End Function
 
+    ''' <summary>The lines as Ventas gives them, with the stores' Potencial and Visitantes (0: no store traffic is recorded, as in the
+    ''' POS sales summary).</summary>
     Public Shared Function DMAnalisisXcanal(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object, ByVal IdPersona As Integer, ByVal Filtro2 As Object) As DataTable
-        Return Ventas(Desde, Hasta, Filtro, IdPersona, Filtro2)
+        Dim dt = Ventas(Desde, Hasta, Filtro, IdPersona, Filtro2)
+        dt.Columns.Add("Potencial", GetType(Decimal), "0")
+        dt.Columns.Add("Visitantes", GetType(Decimal), "0")
+        Return dt
     End Function
 
     ''' <summary>The sales analysis (AnalisisVentas): the lines between the dates, Filtro given SQL over the aliases, IdPersona (not 0) one customer.</summary>
