@@ -27,7 +27,7 @@ Public Class ValesGiftCardTests
     Public Sub Regla_de_vales_automaticos_trae_solo_sus_marcas_y_categorias()
         Dim BL As New ValeAutomatico_BL
         Dim BE As New ValeAutomatico_BE With {.descripcion = "REGLA PRUEBA", .abreviado = "RP", .fecha_inicio = Today, .fecha_fin = Today.AddDays(30), .importe_consumo = 100,
-            .importe_vale = 10, .idmotivo = 1, .codigo_estado = "01",
+            .importe_vale = 10, .fecha_emision_vale = Today, .fecha_caducidad_vale = Today.AddDays(60), .idmotivo = 1, .codigo_estado = "01",
             .marcas = New List(Of ValeAutomatico_BE.MarcasBE) From {New ValeAutomatico_BE.MarcasBE With {.codigo_marca = 1}},
             .categorias = New List(Of ValeAutomatico_BE.CategoriasBE) From {New ValeAutomatico_BE.CategoriasBE With {.idcategoria = 1}}}
         Assert.True(BL.nuevo(BE))
