@@ -311,7 +311,8 @@ Public Class Persona_BL
 #Region "Asistencia"
 
     Private Const ListaAsistencia As String = "SELECT a.id AS ID, a.id, a.codigo_trabajador AS CODIGO_TRABAJADOR, p.numero_identidad, p.persona AS PERSONA, " &
-        "a.entrada_salida AS ENTRADA_SALIDA, a.fecha AS FECHA, a.hora AS HORA, a.reloj AS RELOJ, a.idsucursal, s.sucursal, a.idauditoria " &
+        "a.entrada_salida AS ENTRADA_SALIDA, a.fecha AS FECHA, a.hora AS HORA, a.reloj AS RELOJ, a.idsucursal, s.sucursal, a.idauditoria, (SELECT MIN(h.horario) " &
+        "FROM personas_horarios ph INNER JOIN horario h ON h.codigo_horario = ph.codigo_horario WHERE ph.idpersona = a.idpersona) AS horario " &
         "FROM reg_asistencia a LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN m_sucursales s ON s.idsucursal = a.idsucursal WHERE a.codigo_estado = '01'"
 
     ''' <summary>Attendance marks; Filtro is given SQL over a (reg_asistencia).</summary>
@@ -319,11 +320,26 @@ Public Class Persona_BL
         Return Datos.Tabla(ListaAsistencia & Datos.Filtro(Filtro) & " ORDER BY a.fecha, a.hora")
     End Function
 
-    ''' <summary>Per worker and day: first entry (ingreso), last exit (salida) and hours between; Filtro is given SQL over a.</summary>
+    ''' <summary>Per worker and day: first entry (ingreso), last exit (salida) and the time between (horas_trabajadas HH:MM, as whole
+    ''' hours horas_trabajadas1 and minutos_trabajados, total_horas in hours), the minutes late against the entry of the worker's
+    ''' schedule (horario) that weekday (tardanzas), day name and week, and the worker's area, cargo, gerencia, empresa and
+    ''' fecha_ingreso; Filtro is given SQL over a.</summary>
     Public Shared Function listaRegAsistenciaDia(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.idpersona, p.persona, p.numero_identidad, a.fecha, MIN(CASE WHEN a.entrada_salida = 'E' THEN a.hora END) AS ingreso, " &
-            "MAX(CASE WHEN a.entrada_salida = 'S' THEN a.hora END) AS salida, a.idsucursal FROM reg_asistencia a LEFT JOIN persona p ON p.idpersona = a.idpersona " &
-            "WHERE a.codigo_estado = '01'" & Datos.Filtro(Filtro) & " GROUP BY a.idpersona, p.persona, p.numero_identidad, a.fecha, a.idsucursal ORDER BY a.fecha, p.persona")
+        Return Datos.Tabla("SELECT x.*, s.sucursal, x.minutos / 60 AS horas_trabajadas1, x.minutos % 60 AS minutos_trabajados, " &
+            "LPAD(CAST(x.minutos / 60 AS varchar(10)), 2, '0') || ':' || LPAD(CAST(x.minutos % 60 AS varchar(10)), 2, '0') AS horas_trabajadas, ROUND(x.minutos / 60.0, 2) AS total_horas, " &
+            "CASE EXTRACT(ISODOW FROM x.fecha) WHEN 1 THEN 'LUNES' WHEN 2 THEN 'MARTES' WHEN 3 THEN 'MIERCOLES' WHEN 4 THEN 'JUEVES' WHEN 5 THEN 'VIERNES' WHEN 6 THEN 'SABADO' " &
+            "ELSE 'DOMINGO' END AS dia_semana, CAST(EXTRACT(WEEK FROM x.fecha) AS int) AS semana, hr.horario, COALESCE(GREATEST(0, CAST(FLOOR(EXTRACT(EPOCH FROM CAST(x.ingreso AS time) - " &
+            "CAST(CASE EXTRACT(ISODOW FROM x.fecha) WHEN 1 THEN hr.luning WHEN 2 THEN hr.maring WHEN 3 THEN hr.mieing WHEN 4 THEN hr.jueing WHEN 5 THEN hr.vieing WHEN 6 THEN hr.sabing " &
+            "ELSE hr.doming END AS time)) / 60) AS int)), 0) AS tardanzas, ar.area, ca.cargo, t.gerencia, e.empresa, t.fecha_ingreso " &
+            "FROM (SELECT a.idpersona, p.persona, p.numero_identidad, a.fecha, MIN(CASE WHEN a.entrada_salida = 'E' THEN a.hora END) AS ingreso, " &
+            "MAX(CASE WHEN a.entrada_salida = 'S' THEN a.hora END) AS salida, a.idsucursal, COALESCE(GREATEST(0, CAST(FLOOR(EXTRACT(EPOCH FROM " &
+            "CAST(MAX(CASE WHEN a.entrada_salida = 'S' THEN a.hora END) AS time) - CAST(MIN(CASE WHEN a.entrada_salida = 'E' THEN a.hora END) AS time)) / 60) AS int)), 0) AS minutos " &
+            "FROM reg_asistencia a LEFT JOIN persona p ON p.idpersona = a.idpersona " &
+            "WHERE a.codigo_estado = '01'" & Datos.Filtro(Filtro) & " GROUP BY a.idpersona, p.persona, p.numero_identidad, a.fecha, a.idsucursal) x " &
+            "LEFT JOIN m_sucursales s ON s.idsucursal = x.idsucursal LEFT JOIN trabajador t ON t.idpersona = x.idpersona AND t.secuencia = " &
+            "(SELECT MAX(t2.secuencia) FROM trabajador t2 WHERE t2.idpersona = x.idpersona) LEFT JOIN area ar ON ar.idarea = t.idarea LEFT JOIN cargo ca ON ca.idcargo = t.idcargo " &
+            "LEFT JOIN empresa e ON e.idempresa = t.idempresa LEFT JOIN horario hr ON hr.codigo_horario = (SELECT MIN(ph.codigo_horario) FROM personas_horarios ph WHERE ph.idpersona = x.idpersona) " &
+            "ORDER BY x.fecha, x.persona")
     End Function
 
     ''' <summary>Attendance of the head office per worker and day (num_doc, apellidos, nombres, fecha, entro, salio);

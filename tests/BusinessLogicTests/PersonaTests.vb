@@ -31,4 +31,24 @@ Public Class PersonaTests
         Assert.False(Persona_BL.Verifica_RUC("1234"))
     End Sub
 
+    ''' <summary>A worker's day in the attendance analysis (RegAsistencias): hours between the first entry and the last exit and the
+    ''' minutes late against the seeded office schedule (Monday 09:00) of the seeded worker.</summary>
+    <Fact>
+    Public Sub Asistencia_del_dia_da_horas_y_tardanza()
+        Dim lunes = New Date(2001, 1, 8)
+        Dim ids = {"09:20:00", "18:05:00"}.Select(Function(hora, i)
+                                                      Dim BE As New IngresoSalidaTrabajador_BE With {.IDPERSONA = 3, .CODIGO_TRABAJADOR = "12345678", .ENTRADA_SALIDA = If(i = 0, "E", "S"),
+                                                          .FECHA = lunes, .HORA = hora, .RELOJ = 1, .IDSUCURSAL = 1, .USUARIO_CREACION = "ADMIN", .MAQUINA_CREACION = "PRUEBA"}
+                                                      Assert.True(Persona_BL.NuevoRegAsistencia(BE))
+                                                      Return BE.ID
+                                                  End Function).ToList()
+        Try
+            Dim fila = Persona_BL.listaRegAsistenciaDia(" and a.FECHA >= '20010108' and a.FECHA <= '20010108' and a.idpersona = 3").Rows(0)
+            Assert.Equal({"08:45", "8", "45", "20", "LUNES", "OFICINA 09:00-18:00"},
+                         {"horas_trabajadas", "horas_trabajadas1", "minutos_trabajados", "tardanzas", "dia_semana", "horario"}.Select(Function(c) CStr(fila(c))))
+        Finally
+            ids.ForEach(Sub(id) Persona_BL.Eliminar_Horario_Trabajador(id, "ADMIN"))
+        End Try
+    End Sub
+
 End Class
