@@ -41,7 +41,15 @@ Partial Public Class SolicitudesRecepcion
         If e.Column.FieldName = "ok" Then gvCabecera.SetRowCellValue(e.RowHandle, e.Column, e.Value)
     End Sub
 
-    Private Sub btnAnular_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnular.ItemClick, btnSolicitud.ItemClick
+    ' Anular offers what it annuls, as its two items say: the whole request (Solicitud) or the focused line (Item).
+    Private Sub btnAnular_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnular.ItemClick
+        Dim menu As New DevExpress.XtraBars.PopupMenu(BarManager1)
+        menu.ItemLinks.Add(btnSolicitud)
+        menu.ItemLinks.Add(btnCancelaItem)
+        menu.ShowPopup(Control.MousePosition)
+    End Sub
+
+    Private Sub btnSolicitud_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSolicitud.ItemClick
         Dim vista = If(XtraTabControl1.SelectedTabPage Is XtraTabPage1, gvCabecera, gvCabeceraH)
         If Not vista.GetFocusedRowCellValue("idsolicitud") > 0 Then
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
