@@ -148,7 +148,7 @@ Partial Public Class Tran_Liquidacion_Edit
             frm.BE.Centro_Costo = Trim(CStr(GridView2.GetFocusedRowCellValue("centro_costo")))
             frm.BE.Codigo_Documento = Trim(GridView2.GetFocusedRowCellValue("codigo_documento"))
             frm.BE.Documento = CStr(GridView2.GetFocusedRowCellValue("documento"))
-            frm.BE.Importe = CDec(GridView2.GetFocusedRowCellValue("importe"))
+            frm.BE.Importe = Math.Abs(CDec(GridView2.GetFocusedRowCellValue("importe")))
             frm.BE.Adelanto = CStr(GridView2.GetFocusedRowCellValue("adelanto"))
             frm.BE.DH = CStr(GridView2.GetFocusedRowCellValue("dh"))
             frm.BE.IdAnexo = CInt(GridView2.GetFocusedRowCellValue("idanexo"))
@@ -188,15 +188,15 @@ Partial Public Class Tran_Liquidacion_Edit
                     ' local and 28.57 dollars. Unless the currency is "02", a non-zero tipo_cambio
                     ' is needed.
                     If row("codigo_moneda") = "01" Then
-                        row("importe_soles") = Math.Abs(row("importe"))
+                        row("importe_soles") = row("importe")
                     Else
-                        row("importe_soles") = Math.Abs(row("importe")) * row("tipo_cambio")
+                        row("importe_soles") = row("importe") * row("tipo_cambio")
                     End If
 
                     If row("codigo_moneda") = "02" Then
-                        row("importe_dolares") = Math.Abs(row("importe"))
+                        row("importe_dolares") = row("importe")
                     Else
-                        row("importe_dolares") = Math.Abs(row("importe")) / row("tipo_cambio")
+                        row("importe_dolares") = row("importe") / row("tipo_cambio")
                     End If
 
                     ' Account takes precedence over budget item, which takes precedence over
@@ -250,15 +250,15 @@ Partial Public Class Tran_Liquidacion_Edit
 
 
                 If row("codigo_moneda") = "01" Then
-                    row("importe_soles") = Math.Abs(row("importe"))
+                    row("importe_soles") = row("importe")
                 Else
-                    row("importe_soles") = Math.Abs(row("importe")) * row("tipo_cambio")
+                    row("importe_soles") = row("importe") * row("tipo_cambio")
                 End If
 
                 If row("codigo_moneda") = "02" Then
-                    row("importe_dolares") = Math.Abs(row("importe"))
+                    row("importe_dolares") = row("importe")
                 Else
-                    row("importe_dolares") = Math.Abs(row("importe")) / row("tipo_cambio")
+                    row("importe_dolares") = row("importe") / row("tipo_cambio")
                 End If
 
                 row("codigo") = IIf(frm.BE.Cuenta <> "", frm.BE.Cuenta, IIf(frm.BE.Partida <> "", frm.BE.Partida, frm.BE.Codigo_Concepto))

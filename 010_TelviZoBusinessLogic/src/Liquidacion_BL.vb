@@ -21,8 +21,8 @@ Public Class Liquidacion_BL
     Public Shared Function Listar_Todos_Detalles(ByVal IdLiquidacion As Object) As DataTable
         Return Credito_BL.Vacias(Datos.Tabla("SELECT d.*, d.cuenta AS codigo, d.cuenta_nombre AS descripcion, d.dh AS tipo, d.tipo_cambio AS tipo_cambio_original, " &
                            "CAST('N' AS varchar(1)) AS adelanto, CAST('' AS varchar(150)) AS anexo, 0 AS idanexo, 0 AS idtransaccion, 0 AS cheque_item, " &
-                           "CASE WHEN d.codigo_moneda = '02' THEN ABS(d.importe) * d.tipo_cambio ELSE ABS(d.importe) END AS importe_soles, " &
-                           "CASE WHEN d.codigo_moneda = '02' THEN ABS(d.importe) ELSE ABS(d.importe) / NULLIF(d.tipo_cambio, 0) END AS importe_dolares " &
+                           "CASE WHEN d.codigo_moneda = '02' THEN d.importe * d.tipo_cambio ELSE d.importe END AS importe_soles, " &
+                           "CASE WHEN d.codigo_moneda = '02' THEN d.importe ELSE d.importe / NULLIF(d.tipo_cambio, 0) END AS importe_dolares " &
                            "FROM liquidacion_detalle d WHERE d.idliquidacion = @id ORDER BY d.liquidacion_item", "@id", FilasCompras.Id(IdLiquidacion)))
     End Function
 
@@ -42,6 +42,7 @@ Public Class Liquidacion_BL
                                           Datos.DeBE(BE, "@e", Datos.IdEmpresa()))
             Detalles(l, BE)
             Pagos(l, BE, BE_Prov)
+            Movimientos(l, BE, BE_CtaBcoMov)
             l.Confirmar()
         End Using
         Return BE.IdLiquidacion
@@ -56,6 +57,8 @@ Public Class Liquidacion_BL
             Detalles(l, BE)
             l.Ejecutar("DELETE FROM movimiento_provision WHERE idliquidacion = @id", "@id", BE.IdLiquidacion)
             Pagos(l, BE, BE_Prov)
+            l.Ejecutar("DELETE FROM movimiento_cuenta_banco WHERE codigo_liquidacion = @id AND automatico = 'S'", "@id", BE.IdLiquidacion)
+            Movimientos(l, BE, BE_CtaBcoMov)
             l.Confirmar()
         End Using
         Return True
@@ -73,6 +76,14 @@ Public Class Liquidacion_BL
         Compensacion_BL.Pagos(l, BE_Prov, "idliquidacion", BE.IdLiquidacion)
     End Sub
 
+    ''' <summary>The bank movements the settlement makes (what returns to the account of an advance), numbered in their account and tied to it.</summary>
+    Private Shared Sub Movimientos(ByVal l As Datos.Lote, ByVal BE As Liquidacion_BE, ByVal BE_CtaBcoMov As List(Of Movimiento_Cuenta_Banco_BE))
+        For Each m In If(BE_CtaBcoMov, New List(Of Movimiento_Cuenta_Banco_BE))
+            m.Codigo_Liquidacion = BE.IdLiquidacion
+            Movimiento_Cuenta_Banco_BL.Grabar(l, m, Nothing, True)
+        Next
+    End Sub
+
     Private Shared Sub Detalles(ByVal l As Datos.Lote, ByVal BE As Liquidacion_BE)
         If BE.Detalles Is Nothing Then Return
         l.Ejecutar("DELETE FROM liquidacion_detalle WHERE idliquidacion = @id", "@id", BE.IdLiquidacion)
@@ -82,12 +93,19 @@ Public Class Liquidacion_BL
             If d.Liquidacion_Item = 0 Then d.Liquidacion_Item = n
             l.Ejecutar("INSERT INTO liquidacion_detalle (idliquidacion, " & CamposDetalle & ") VALUES (@id, @" & CamposDetalle.Replace(", ", ", @") & ")", Datos.DeBE(d, "@id", BE.IdLiquidacion))
         Next
+        ' The screen hands no names: each line keeps its person's name and its document as the lists show them (doc).
+        l.Ejecutar("UPDATE liquidacion_detalle d SET persona = COALESCE((SELECT p.persona FROM persona p WHERE p.idpersona = d.idpersona), ''), " &
+                   "doc = COALESCE((SELECT b.abreviado FROM documento b WHERE b.codigo_documento = d.codigo_documento) || ' ' || d.documento, d.documento) WHERE d.idliquidacion = @id", "@id", BE.IdLiquidacion)
     End Sub
 
     ''' <summary>Records (or rewrites) the voucher the screen built for the settlement; its id, or the one the settlement had.</summary>
     Private Shared Function Voucher(ByVal l As Datos.Lote, ByVal BE As Liquidacion_BE, ByVal BE_Vou As Voucher_BE) As Integer
         If BE_Vou Is Nothing Then Return BE.IdVoucher
         If BE_Vou.IdVoucher = 0 Then BE_Vou.IdVoucher = BE.IdVoucher
+        ' The lines' amounts carry the sign of their side (a credit note is negative); the voucher's side is their D/H.
+        For Each d In If(BE_Vou.Detalles, New List(Of Voucher_BE.DetalleBE))
+            d.Importe_Soles = Math.Abs(d.Importe_Soles) : d.Importe_Dolares = Math.Abs(d.Importe_Dolares)
+        Next
         Dim idv = Voucher_BL.Grabar(l, BE_Vou)
         Return If(idv > 0, idv, BE.IdVoucher)
     End Function

@@ -1,4 +1,4 @@
-''' <summary>What the finance and accounting screens read from the business layer: the vouchers list and edit (Tran_Voucher,
+﻿''' <summary>What the finance and accounting screens read from the business layer: the vouchers list and edit (Tran_Voucher,
 ''' Tran_Voucher_Edit), the posting of sales (ContabilizarVentas) and the accounting destination of a cost centre
 ''' (Man_Centro_Costo_Contable_Edit).</summary>
 Public Class FinanzasContabilidadTests
@@ -139,16 +139,22 @@ Public Class FinanzasContabilidadTests
         Dim BE As New Liquidacion_BE With {.Fecha = New Date(2026, 10, 5), .Glosa = "LIQ", .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .IdPersona = 2, .Tipo_Persona = 2,
             .Codigo_Estado = "01", .Detalles = New List(Of Liquidacion_BE.DetalleBE) From {Linea("4212", "D"), Linea("1041", "H")}}
         Dim Vou As New Voucher_BE With {.Fecha = BE.Fecha, .Anio = 2026, .Mes = 10, .Codigo_Libro = "LI", .Glosa = "LIQ", .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Moneda = "S",
-            .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("4212", "D", 80D), VoucherTests.Linea("1041", "H", 80D)}}
+            .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("4212", "D", 80D), VoucherTests.Linea("1041", "H", -80D)}}
         Dim factura = CompensacionTests.Provision("001", 80D)
         Dim pago As New Provision_BE.MovimientoBE With {.IdProvision = factura, .Codigo_Banco = "", .Cuenta_Banco = "", .Tipo_Pago = "07", .Fecha = BE.Fecha, .Importe = 80D,
             .Importe_Soles = 80D, .Importe_Dolares = 21.33D, .Tipo_Cambio = 3.75D, .Es_Detraccion = "N"}
-        Dim id = Liquidacion_BL.Nuevo(BE, New List(Of Provision_BE.MovimientoBE) From {pago}, Vou, Nothing)
+        ' What returns to the advance's account, as Grabar_Ingreso hands it.
+        Dim vuelto As New Movimiento_Cuenta_Banco_BE With {.Codigo_Banco = "02", .Cuenta_Banco = "193-0000001-0-01", .Fecha = BE.Fecha, .Codigo_Moneda = "01", .Ingreso_Egreso = "I",
+            .Descripcion = "LIQ", .Tipo_Cambio = 3.75D, .Importe = 20D, .Tipo_Persona = 2, .IdPersona = 2, .Automatico = "S"}
+        Dim id = Liquidacion_BL.Nuevo(BE, New List(Of Provision_BE.MovimientoBE) From {pago}, Vou, New List(Of Movimiento_Cuenta_Banco_BE) From {vuelto})
+        Assert.Equal(id, Movimiento_Cuenta_Banco_BL.Obtener_Cabecera("02", "193-0000001-0-01", vuelto.Movimiento).Codigo_Liquidacion)
         Assert.Equal(0D, CDec(Provision_BL.Listar_Todos_Cabecera(0, 0, "a.idprovision=" & factura, False, True, False).Rows(0)("saldo_total_soles")))
         Assert.True(Vou.IdVoucher > 0)
         Assert.Equal(Vou.IdVoucher, Liquidacion_BL.Obtener_Cabecera(id).IdVoucher)
         Dim haber = Liquidacion_BL.Listar_Todos_Detalles(id).Select("dh='H'")(0)
-        Assert.Equal(80D, CDec(haber("importe_soles")))
+        Assert.Equal("N", Vou.Asiento_Descuadrado)
+        Assert.Equal(-80D, CDec(haber("importe_soles")))
+        Assert.NotEqual("", CStr(haber("persona")))
         Assert.Equal(0, CInt(haber("idanexo")))
     End Sub
 
