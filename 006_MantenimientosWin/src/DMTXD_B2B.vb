@@ -118,7 +118,7 @@ Partial Public Class DMTXD_B2B
         deFechaInicio.EditValue = New Date(Now.Year, Now.Month, 1)
         deFechaFin.EditValue = Now()
 
-        cbTXD.Properties.DataSource = Valores(Sucursal_BL.Lista_CBCorp2, "sucursal", "TXD")
+        cbTXD.Properties.DataSource = Valores(VentasBI_BL.DMVentas_TXDCliente, "TXD", "TXD")
         cboMarca.Properties.DataSource = Valores(Marca_BL.Lista_CB(False, False), "marca", "MARCA")
         cboSubCategoria.Properties.DataSource = Valores(FamiliaCategoria_BL.Lista_CB2(False), "categoria", "SUBCATEGORIA")
         cboLinea.Properties.DataSource = Valores(FamiliaLinea_BL.Lista_CB2(0, False, False), "linea", "LINEA")

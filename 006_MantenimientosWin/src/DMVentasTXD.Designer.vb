@@ -1221,7 +1221,7 @@ Partial Class DMVentasTXD
         'LabelControl6
         '
         Me.LabelControl6.Appearance.Font = New System.Drawing.Font("Arial", 9.75!)
-        Me.LabelControl6.Location = New System.Drawing.Point(1060, 42)
+        Me.LabelControl6.Location = New System.Drawing.Point(748, 92)
         Me.LabelControl6.Margin = New System.Windows.Forms.Padding(2)
         Me.LabelControl6.Name = "LabelControl6"
         Me.LabelControl6.Size = New System.Drawing.Size(20, 16)
@@ -1231,7 +1231,7 @@ Partial Class DMVentasTXD
         'LabelControl5
         '
         Me.LabelControl5.Appearance.Font = New System.Drawing.Font("Arial", 9.75!)
-        Me.LabelControl5.Location = New System.Drawing.Point(904, 42)
+        Me.LabelControl5.Location = New System.Drawing.Point(594, 92)
         Me.LabelControl5.Margin = New System.Windows.Forms.Padding(2)
         Me.LabelControl5.Name = "LabelControl5"
         Me.LabelControl5.Size = New System.Drawing.Size(27, 16)
@@ -1242,7 +1242,7 @@ Partial Class DMVentasTXD
         '
         Me.deFechaFin.EditValue = Nothing
         Me.deFechaFin.EnterMoveNextControl = True
-        Me.deFechaFin.Location = New System.Drawing.Point(1082, 35)
+        Me.deFechaFin.Location = New System.Drawing.Point(770, 88)
         Me.deFechaFin.Margin = New System.Windows.Forms.Padding(2)
         Me.deFechaFin.Name = "deFechaFin"
         Me.deFechaFin.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!)
@@ -1274,7 +1274,7 @@ Partial Class DMVentasTXD
         '
         Me.deFechaInicio.EditValue = Nothing
         Me.deFechaInicio.EnterMoveNextControl = True
-        Me.deFechaInicio.Location = New System.Drawing.Point(939, 35)
+        Me.deFechaInicio.Location = New System.Drawing.Point(625, 88)
         Me.deFechaInicio.Margin = New System.Windows.Forms.Padding(2)
         Me.deFechaInicio.Name = "deFechaInicio"
         Me.deFechaInicio.Properties.Appearance.Font = New System.Drawing.Font("Arial", 9.75!)

@@ -22,10 +22,17 @@ Public Class VentasBI_BL
 
     ''' <summary>The lines between the dates: Filtro is given SQL over the aliases a, g, f, h, x, d, j; IdPersona (not 0) one customer;
     ''' Filtro2 given SQL over the row (T1: departamento, provincia, distrito, zona, TXD ...; FECHA, venta_neta_actual and costo_venta_txd
-    ''' are the day, the net sale and its cost under the names of the B2B pivot, costo_venta2_q that net cost as DMVentas names it).</summary>
+    ''' are the day, the net sale and its cost under the names of the B2B pivot, costo_venta2_q that net cost as DMVentas names it; the
+    ''' department store (TXD, departamental) is the customer, its store (sucursal_txd, *_LOCAL_TXD) the branch that sold, its corner the
+    ''' brand, and the *_txd, *_SB and *_ACTUAL names give the line's product, parent, season, cost, price and units).</summary>
     Friend Shared Function Ventas(Desde As Object, Hasta As Object, Filtro As Object, IdPersona As Integer, Filtro2 As Object) As DataTable
         Return Datos.Tabla("SELECT * FROM (SELECT v.*, CAST(NULL AS varchar(100)) AS departamento, CAST(NULL AS varchar(100)) AS provincia, CAST(NULL AS varchar(100)) AS zona, " &
-                           "v.sucursal AS TXD, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd, v.costo_venta AS costo_venta2_q FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
+                           "v.persona AS TXD, v.persona AS departamental, v.marca AS corner_marca_txd, v.codigo_marca AS idcorner, v.sucursal AS sucursal_txd, v.idsucursal AS idsucursal_txd, " &
+                           "v.codigo_producto AS codigo_producto_txd, v.producto AS producto_txd, v.codigo_padre AS padre_txd, v.codigo_padre AS codigo_padre_txt, v.temporada AS temporada_txd, " &
+                           "v.costo_unitario AS costo_unitario_txd, v.precio_unitario AS pvp_publico, v.codigo_padre AS CODIGO_PADRE_SB, v.codigo_producto AS CODIGO_HIJO_SB, " &
+                           "v.producto AS DESC_HIJO_SB, v.codigo_producto AS SKU_TXD, v.codigo_padre AS SKU_PADRE_TXD, v.producto AS DESC_HIJO_TXD, v.idsucursal AS CODIGO_LOCAL_TXD, " &
+                           "v.sucursal AS DESC_LOCAL_TXD, v.temporada AS TEMPORADA_SB, v.temporada AS TEMPORADA_TXD, v.cantidad AS VENTA_UND_ACTUAL, v.costo_venta AS VENTA_COSTO_ACTUAL, " &
+                           "v.importe_subtotal - v.costo_venta AS CONTRIBUICION_TOTAL, CAST(EXTRACT(DAY FROM v.fecha_documento) AS int) AS DIA, CAST(EXTRACT(WEEK FROM v.fecha_documento) AS int) AS SEMANA, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd, v.costo_venta AS costo_venta2_q FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
                            " ORDER BY T1.fecha_documento, T1.idtransaccion, T1.secuencia", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1), "@p", IdPersona)
     End Function
 
@@ -58,9 +65,9 @@ Public Class VentasBI_BL
         Return Ventas(Desde, Hasta, Filtro, CInt(Val(If(IdPersona, 0))), Filtro2)
     End Function
 
-    ''' <summary>The customers who bought (idpersona, persona).</summary>
+    ''' <summary>The customers who bought (idpersona, persona; TXD, the department store as the sales rows name it).</summary>
     Public Shared Function DMVentas_TXDCliente() As DataTable
-        Return Datos.Tabla("SELECT DISTINCT p.idpersona, p.persona, p.numero_identidad FROM cabecera_documento c INNER JOIN persona p ON p.idpersona = c.idpersona ORDER BY p.persona")
+        Return Datos.Tabla("SELECT DISTINCT p.idpersona, p.persona, p.numero_identidad, p.persona AS TXD FROM cabecera_documento c INNER JOIN persona p ON p.idpersona = c.idpersona ORDER BY p.persona")
     End Function
 
     ''' <summary>Warehouse movements between the dates (a: movement line, b: product); Filtro is given SQL over them.</summary>

@@ -80,13 +80,13 @@ Public Class PantallasFTests
     End Sub
 
     <Fact>
-    Public Sub DMTXD_B2BActualizarTomaLasVentasDeLaSucursalMarcada()
+    Public Sub DMTXD_B2BActualizarTomaLasVentasDelTXDMarcado()
         Dim codigo = "PFTX" & Now.Ticks Mod 100000000
         Dim id = Venta(New Date(2001, 5, 10), codigo, 1, 12)
         Try
             Using pantalla As New DMTXD_B2B
                 pantalla.Show()
-                Ctl(pantalla, "cbTXD").EditValue = CStr(Ejecutar("SELECT sucursal FROM m_sucursales WHERE idsucursal = 1"))
+                Ctl(pantalla, "cbTXD").EditValue = "CLIENTE PRUEBA"
                 Consultar(pantalla, New Date(2001, 5, 1), New Date(2001, 5, 31), codigo, "btnActualizar")
                 Assert.Equal(codigo, Tabla(pantalla, "PivotGridControl1").Rows.Cast(Of DataRow).Single()("codigo_producto"))
             End Using

@@ -1,4 +1,4 @@
-''' <summary>The document archive's list (RegistroDocumentos) and the B2B data mart (DMTXD_B2B): the columns their grids bind.</summary>
+''' <summary>The document archive's list (RegistroDocumentos) and the B2B data marts (DMTXD_B2B, DMVentasTXD_B2B): the columns their grids bind.</summary>
 Public Class ArchivoYVentasBITests
 
     Public Sub New()
@@ -43,12 +43,14 @@ Public Class ArchivoYVentasBITests
     Public Sub DataMart_B2B_trae_fecha_venta_neta_y_costo()
         Dim dia = New Date(2001, 2, 3)
         Dim id = CInt(Valor("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, importe_total, " &
-                            "codigo_moneda, codigo_estado) VALUES (1, 1, '03', 1, 7, 'B001-7', @f, 59, '01', '12') RETURNING idtransaccion", "@f", dia))
+                            "codigo_moneda, codigo_estado, idpersona) VALUES (1, 1, '03', 1, 7, 'B001-7', @f, 59, '01', '12', 15) RETURNING idtransaccion", "@f", dia))
         Try
             Valor("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, precio_unitario, importe_subtotal, importe_impuesto, importe_total, " &
                   "costo_unitario) VALUES (@id, 1, 'B2B-1', 'PRODUCTO B2B', 2, 29.5, 50, 9, 59, 20)", "@id", id)
-            ' As DMTXD_B2B asks: its checked values over the row T1 (3-argument form).
-            Dim fila = VentasBI_BL.DMVentasTXD(dia, dia, " and T1.idtransaccion = " & id).Rows(0)
+            ' As DMVentasTXD_B2B asks: the department store (the customer) ticked in its list, over the row T1 (3-argument form).
+            Dim txd = CStr(VentasBI_BL.DMVentas_TXDCliente().Select("idpersona = 15")(0)("TXD"))
+            Dim fila = VentasBI_BL.DMVentasTXD(dia, dia, " AND T1.TXD ='" & txd.Replace("'", "''") & "' and T1.idtransaccion = " & id).Rows(0)
+            Assert.Equal({txd, "SEDE PRINCIPAL", "B2B-1"}, {CStr(fila("departamental")), CStr(fila("sucursal_txd")), CStr(fila("CODIGO_HIJO_SB"))})
             Assert.Equal(dia, CDate(fila("FECHA")))
             Assert.Equal(50D, CDec(fila("venta_neta_actual")))
             Assert.Equal(40D, CDec(fila("costo_venta_txd")))
