@@ -13,6 +13,8 @@ bash stubs/WhatsApp/start.sh >/dev/null || { echo "0 passed, 1 failed"; exit 1; 
 # What start.sh prepares for the program: the folders its settings name and the company's certificate.
 grep -o '/var/lib/telvizo/[^"]*' 006_MantenimientosWin/src/App.config | sort -u | xargs mkdir -p
 bash stubs/Certificado/crear.sh >/dev/null
+# start.sh's settings files C:\Torberio-Data\*.ini, beside each test assembly (Mono tests the name as written, opens it below C:/Torberio-Data).
+for d in tests/*/bin/Debug; do for f in 006_MantenimientosWin/src/Torberio-Data/*.ini; do mkdir -p "$d/C:/Torberio-Data"; cp "$f" "$d/C:/Torberio-Data/"; cp "$f" "$d/C:\\Torberio-Data\\${f##*/}"; done; done
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :91 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!
   export DISPLAY=:91; trap 'kill $xvfb' EXIT
@@ -29,8 +31,8 @@ for dll in tests/*/bin/Debug/*Tests.dll; do
   p=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -o 'passed="[0-9]*"' | grep -o '[0-9]*')
   f=$(grep -o '<assembly [^>]*' "/tmp/$name.xml" | grep -oE ' (failed|errors)="[0-9]*"' | grep -o '[0-9]*' | awk '{s+=$1} END {print s+0}')
   # The screen tests answer modal dialogs on timers and idle events: a failed test runs once more alone, and counts as
-  # passed only when that run passes (both runs are printed above).
-  again=$(grep -o '<test name="[^"]*"[^>]*result="Fail"' "/tmp/$name.xml" | sed 's/<test name="\([^"]*\)".*/\1/')
+  # passed only when that run passes (both runs are printed above); a theory runs all its cases again.
+  again=$(grep -o '<test name="[^"]*"[^>]*result="Fail"' "/tmp/$name.xml" | sed 's/<test name="\([^"(]*\).*/\1/')
   [ "$rc" -ne 0 ] && [ -z "$again" ] && status=1
   for t in $again; do
     echo "once more: $t"

@@ -28,7 +28,7 @@ Public Class ConsultasStock_BL
                 Case Else : s &= " AND (d.codigo_producto LIKE '%' || @f || '%' OR p.producto LIKE '%' || @f || '%')"
             End Select
         End If
-        If Texto(Codigo_Categoria) <> "" Then s &= " AND CAST(p.codigo_categoria AS varchar(20)) = ANY(string_to_array(@cat, ','))"
+        If Texto(Codigo_Categoria) <> "" AndAlso Texto(Codigo_Categoria) <> "0" Then s &= " AND CAST(p.codigo_categoria AS varchar(20)) = ANY(string_to_array(@cat, ','))"
         If Texto(Codigo_Linea) <> "" Then s &= " AND CAST(p.codigo_linea AS varchar(20)) = ANY(string_to_array(@lin, ','))"
         If Texto(Codigo_Marca) <> "" Then s &= " AND CAST(p.codigo_marca AS varchar(20)) = ANY(string_to_array(@mar, ','))"
         Return s
@@ -146,11 +146,12 @@ Public Class ConsultasStock_BL
     End Function
 
     ''' <summary>Exits charged to budget items (partida) in the dates; Filtro is given SQL (aliases k, d).</summary>
+    ' The kardex is h, as the screen's warehouse filter (AnalisisPartidas) names it.
     Public Shared Function AnalisisPartidas(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla("SELECT k.fecha, al.almacen, CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS documento, d.partida, " &
-            "d.partida AS partida_nombre, d.codigo_producto, " & Prod & ", d.cantidad, d.costo_movimiento, d.costo_movimientod FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
-            "LEFT JOIN almacen al ON al.idalmacen = k.idalmacen LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE k.codigo_estado <> '05' AND k.tipo_movimiento = 'S' " &
-            "AND COALESCE(d.partida, '') <> '' AND k.fecha >= @d AND k.fecha < @h" & Datos.Filtro(Filtro) & " ORDER BY k.fecha",
+        Return Datos.Tabla("SELECT h.fecha, al.almacen, CAST(h.numero_serie AS varchar(10)) || '-' || CAST(h.numero_documento AS varchar(20)) AS documento, d.partida, " &
+            "d.partida AS partida_nombre, d.codigo_producto, " & Prod & ", d.cantidad, d.costo_movimiento, d.costo_movimientod FROM kardex h JOIN detalle_kardex d ON d.idkardex = h.idkardex " &
+            "LEFT JOIN almacen al ON al.idalmacen = h.idalmacen LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE h.codigo_estado <> '05' AND h.tipo_movimiento = 'S' " &
+            "AND COALESCE(d.partida, '') <> '' AND h.fecha >= @d AND h.fecha < @h" & Datos.Filtro(Filtro) & " ORDER BY h.fecha",
             "@d", Kardex_BL.Fecha(Desde, Desde0).Date, "@h", Kardex_BL.Fecha(Hasta, Today).Date.AddDays(1))
     End Function
 
@@ -174,13 +175,25 @@ Public Class ConsultasStock_BL
                            "LEFT JOIN producto p ON p.codigo_producto = x.codigo_producto WHERE x.idcruce = @id ORDER BY x.codigo_producto", "@id", Kardex_BL.Id(IdCruce))
     End Function
 
-    ''' <summary>Current stock of the warehouse with each product's price in the price list (lista_precio_detalle of the products area).</summary>
+    ''' <summary>Current stock of the warehouse with each product's price in the price list (lista_precio_detalle of the products area): the list,
+    ''' price type, price, discount and offer of the product's own code, else of its parent product (lists are priced on the parent).</summary>
     Public Shared Function stockConListaPrecios(ByVal IdAlmacen As Object, ByVal IdLista As Object) As DataTable
         Dim dt = Saldos(IdAlmacen, Nothing, Nothing, Nothing, Nothing, Nothing, Today, "N", True)
-        dt.Columns.Add("precio", GetType(Decimal))
+        For Each c In {"lista", "tipo_precio"}
+            If Not dt.Columns.Contains(c) Then dt.Columns.Add(c, GetType(String))
+        Next
+        For Each c In {"precio", "porc_descuento", "precio_oferta"}
+            If Not dt.Columns.Contains(c) Then dt.Columns.Add(c, GetType(Decimal))
+        Next
         For Each r As DataRow In dt.Rows
-            r("precio") = CDec(Val(If(Datos.Escalar("SELECT precio FROM lista_precio_detalle WHERE idlista = @l AND codigo_producto = @p", "@l", Kardex_BL.Id(IdLista),
-                                                   "@p", r("codigo_producto").ToString()), 0)))
+            Dim p = Datos.Tabla("SELECT l.lista, t.descripcion AS tipo_precio, d.precio, d.porc_descuento, d.precio_oferta FROM lista_precio_detalle d " &
+                                "JOIN lista_precio l ON l.idlista = d.idlista LEFT JOIN tipo_precio t ON t.idprecio = d.idprecio JOIN producto x ON x.codigo_producto = CAST(@p AS varchar(50)) " &
+                                "WHERE d.idlista = @l AND d.codigo_producto IN (x.codigo_producto, x.codigo_padre) " &
+                                "ORDER BY CASE WHEN d.codigo_producto = x.codigo_producto THEN 0 ELSE 1 END, d.idprecio LIMIT 1", "@l", Kardex_BL.Id(IdLista), "@p", r("codigo_producto").ToString())
+            If p.Rows.Count = 0 Then r("precio") = 0D : Continue For
+            For Each c As DataColumn In p.Columns
+                r(c.ColumnName) = p.Rows(0)(c)
+            Next
         Next
         Return dt
     End Function

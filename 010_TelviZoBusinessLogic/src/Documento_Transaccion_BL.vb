@@ -43,8 +43,8 @@ Public Class Documento_Transaccion_BL
     Private Const Movimientos As String = "SELECT a.idtransaccion, a.movimiento, a.fecha, a.fecha_cobranza, a.codigo_forma_pagoventa, f.forma_pagoventa AS forma_pago, a.codigo_moneda, " &
         "a.importe, a.importe_mn, a.importe_me, a.importe_mn AS importe_soles, a.importe_me AS importe_dolares, a.tipo_cambio, a.importe_retenido, a.codigo_banco, a.cuenta_banco, " &
         "a.numero_cheque, a.banco_cheque, a.flag_cheque, a.glosa, a.documento_referencia, a.documento_referencia AS recibo_cobranza, a.iddistribucion, a.idpedido, a.idliquidacion, " &
-        "a.idvoucher, a.idvoucher_cobranza, a.flag_contabilizado, a.idvendedor, a.codigo_estado, a.idauditoria, c.documento, c.idpersona, c.codigo_documento, c.codigo_forpag " &
-        "FROM movimiento_documento a JOIN cabecera_documento c ON c.idtransaccion = a.idtransaccion " &
+        "a.idvoucher, a.idvoucher_cobranza, a.flag_contabilizado, a.idvendedor, a.codigo_estado, a.idauditoria, h.documento, h.idpersona, h.codigo_documento, h.codigo_forpag " &
+        "FROM movimiento_documento a JOIN cabecera_documento h ON h.idtransaccion = a.idtransaccion LEFT JOIN documento c ON c.codigo_documento = h.codigo_documento " &
         "LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = a.codigo_forma_pagoventa WHERE a.codigo_estado <> '05'"
 
     ''' <summary>Wholesale documents of the period (dates unset: all) with their balance; Filtro is given SQL over a (document),
@@ -56,7 +56,7 @@ Public Class Documento_Transaccion_BL
                                                  Optional ByVal Cancelados As Boolean = False, Optional ByVal Con_Saldo As Boolean = False, Optional ByVal Todos As Boolean = False,
                                                  Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False) As DataTable
         Dim saldo = If(Con_Saldo, " WHERE a.saldo <> 0", If(Cancelados, " WHERE a.saldo = 0", ""))
-        Return Datos.Booleano(Datos.Tabla("SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, s.centro_costo, 0 AS puntos_aplicados, " &
+        Return Datos.Booleano(Datos.Tabla("SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, x.flag_percepcion, x.importe_percepcion, s.centro_costo, 0 AS puntos_aplicados, " &
                            "COALESCE((SELECT MAX(y.idvoucher_cobranza) FROM movimiento_documento y WHERE y.idtransaccion = a.idtransaccion AND y.codigo_estado <> '05'), 0) AS idvoucher_cobranza, " &
                            "COALESCE((SELECT k.flag_cerrado FROM libro_contable_cierre k JOIN libro_contable_detalle l ON l.codigo_libro = k.codigo_libro " &
                            "AND l.concepto = 'REGISTRO DE VENTAS' WHERE k.anio = EXTRACT(YEAR FROM a.fecha_documento) AND k.mes = EXTRACT(MONTH FROM a.fecha_documento) LIMIT 1), 'N') AS flag_periodo_cerrado FROM (" &
@@ -67,8 +67,13 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>Documents sold on credit, with the collections of the period to account for.</summary>
     Public Shared Function Listar_Todos_Cabecera_Credito(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(Movimientos & " AND c.codigo_forpag <> '001' AND c.flag_pos = 'N'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_cobranza") & Datos.Filtro(Filtro) &
-                           " ORDER BY a.fecha_cobranza, a.idtransaccion", "@ini", FechaIni, "@fin", FechaFin)
+        ' With what its list (ContabilizarVentasCredito) shows: the document, its person, currency and branch's cost centre, and the unticked mark.
+        Dim lista = Movimientos.Replace("SELECT a.idtransaccion,", "SELECT c.abreviado || ' ' || h.documento AS doc, p.persona, p.numero_identidad, h.fecha_documento, " &
+            "h.fecha_documento AS fecha_venta, mo.abreviado AS mon, a.importe AS importe_total, a.importe_mn AS importe_total_soles, a.importe_me AS importe_total_dolares, " &
+            "s.centro_costo, 'N' AS ok, a.idtransaccion,").Replace(" WHERE a.codigo_estado <> '05'", " LEFT JOIN persona p ON p.idpersona = h.idpersona " &
+            "LEFT JOIN moneda mo ON mo.codigo_moneda = a.codigo_moneda LEFT JOIN m_sucursales s ON s.idsucursal = h.idsucursal WHERE a.codigo_estado <> '05'")
+        Return Datos.Booleano(Datos.Tabla(lista & " AND h.codigo_forpag <> '001' AND h.flag_pos = 'N'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_cobranza") & Datos.Filtro(Filtro) &
+                           " ORDER BY a.fecha_cobranza, a.idtransaccion", "@ini", FechaIni, "@fin", FechaFin), "ok")
     End Function
 
     ''' <summary>Lines of the document, with the sales account of the product's accounting line in the plan of the document's year
@@ -93,7 +98,7 @@ Public Class Documento_Transaccion_BL
     End Function
 
     Public Shared Function ListaTodosMovimientosPorFechas(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal IdVendedor As Object) As DataTable
-        Return Datos.Tabla(Movimientos & " AND (@v = 0 OR a.idvendedor = @v OR c.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin) & " ORDER BY a.fecha",
+        Return Datos.Tabla(Movimientos & " AND (@v = 0 OR a.idvendedor = @v OR h.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin) & " ORDER BY a.fecha",
                            "@ini", FechaIni, "@fin", FechaFin, "@v", CInt(Val(If(IdVendedor, 0))))
     End Function
 
@@ -138,13 +143,16 @@ Public Class Documento_Transaccion_BL
                 "fecha_vencimiento, idpersona, tipo_persona, nombre, identidad, tipo_identidad_sunat, direccion, direccion_entrega, codigo_moneda, tipo_cambio, codigo_forpag, " &
                 "porcentaje_impuesto, importe_subtotal, importe_impuesto, importe_descuento, importe_inafecto, importe_total, porcentaje_descuento, codigo_estado, codigo_banco, cuenta_banco, " &
                 "idvendedor, documento_ref, idtransaccion_referencia, glosa, comentario, idvoucher, iddistribucion, idproyecto, numero_unico, flag_afecta_inventario, flag_consignacion, " &
-                "flag_pos, flag_enviado, usuario_creacion, maquina_creacion, idauditoria) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
+                "flag_pos, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
                 "@doc, @Fecha_Documento, @Fecha_Vencimiento, @IdPersona, @Tipo_Persona, @Nombre, @RucCliente, @Tipo_Identidad_Sunat, @Direccion, @Direccion_Entrega, @Codigo_Moneda, " &
                 "@Tipo_Cambio, @Codigo_ForPag, @Porc_Impuesto, @Importe_SubTotal, @Importe_IGV, @Importe_Descuento, @Importe_Inafecto, @Importe_Total, @Porc_Descuento, @Codigo_Estado, " &
                 "@Codigo_Banco, @Cuenta_Banco, @IdVendedor, @Documento_Referencia, @IdTransaccion_Origen, @Glosa, @Comentario, @IdVoucher, @IdDistribucion, @IdProyecto, @Numero_Unico, " &
-                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', @usuario, @maquina, @IdAuditoria)",
+                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria)",
                 Datos.DeBE(BE, "@doc", Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
             Lineas(l, BE, BEMovimientos)
+            ' The series moves on to the number used, as the POS sale's does.
+            l.Ejecutar("UPDATE documento_serie SET numero_actual = @n WHERE codigo_documento = @d AND numero_serie = @s AND COALESCE(numero_actual, 0) < @n",
+                       "@n", BE.Numero_Documento, "@d", BE.Codigo_Documento, "@s", BE.Numero_Serie)
             l.Confirmar()
         End Using
         If BE_Kardex IsNot Nothing Then
@@ -178,7 +186,8 @@ Public Class Documento_Transaccion_BL
                 "identidad = @RucCliente, direccion = @Direccion, direccion_entrega = @Direccion_Entrega, codigo_moneda = @Codigo_Moneda, tipo_cambio = @Tipo_Cambio, " &
                 "codigo_forpag = @Codigo_ForPag, porcentaje_impuesto = @Porc_Impuesto, importe_subtotal = @Importe_SubTotal, importe_impuesto = @Importe_IGV, " &
                 "importe_descuento = @Importe_Descuento, importe_inafecto = @Importe_Inafecto, importe_total = @Importe_Total, idvendedor = @IdVendedor, glosa = @Glosa, " &
-                "comentario = @Comentario, documento_ref = @Documento_Referencia, iddistribucion = @IdDistribucion, idauditoria = @IdAuditoria WHERE idtransaccion = @IdTransaccion", Datos.DeBE(BE))
+                "comentario = @Comentario, documento_ref = @Documento_Referencia, iddistribucion = @IdDistribucion, importe_percepcion = @importe_percepcion, idauditoria = @IdAuditoria " &
+                "WHERE idtransaccion = @IdTransaccion", Datos.DeBE(BE))
             Servir(l, BE.IdTransaccion, -1)
             l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)
             If BEMovimientos IsNot Nothing Then l.Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)

@@ -1,5 +1,6 @@
 ''' <summary>Sales analyses (pivot screens DM*): every line sold, with its product's brand (g), category (f), line (h), season (x) and
-''' branch (d, j) at hand, so that the screens' given filter texts apply; credit notes count negative (factor -1).</summary>
+''' branch (d, j) at hand, so that the screens' given filter texts apply; credit notes count negative (factor -1 on their quantities and
+''' cost; their amounts are stored negative).</summary>
 Public Class VentasBI_BL
 
     Friend Const Lineas As String = "SELECT a.*, g.marca, f.categoria, h.linea, x.item AS temporada, d.sucursal, d.sucursal AS punto_emision, d.idcanal, " &
@@ -9,8 +10,8 @@ Public Class VentasBI_BL
         "l.secuencia, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, p.codigo_padre, p.codigo_marca, p.codigo_categoria AS idcategoria, p.codigo_linea AS idlinea, " &
         "p.sublinea, p.coleccion, p.color, p.talla, p.origen, p.codigo_unimed AS unidad_medida, p.codigotemporada, p.codigo_barras, " &
         "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS factor, l.cantidad * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS cantidad, l.precio_unitario, " &
-        "l.porcentaje_descuento AS porc_descuento, l.importe_descuento, (l.importe_subtotal) * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_subtotal, " &
-        "l.importe_impuesto * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_impuesto, l.importe_total * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS importe_total, " &
+        "l.porcentaje_descuento AS porc_descuento, l.importe_descuento, l.importe_subtotal, " &
+        "l.importe_impuesto, l.importe_total, " &
         "l.costo_unitario, l.cantidad * l.costo_unitario * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS costo_venta FROM detalle_documento l " &
         "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
         "LEFT JOIN persona pe ON pe.idpersona = c.idpersona WHERE c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h) a " &
@@ -21,10 +22,17 @@ Public Class VentasBI_BL
 
     ''' <summary>The lines between the dates: Filtro is given SQL over the aliases a, g, f, h, x, d, j; IdPersona (not 0) one customer;
     ''' Filtro2 given SQL over the row (T1: departamento, provincia, distrito, zona, TXD ...; FECHA, venta_neta_actual and costo_venta_txd
-    ''' are the day, the net sale and its cost under the names of the B2B pivot).</summary>
+    ''' are the day, the net sale and its cost under the names of the B2B pivot, costo_venta2_q that net cost as DMVentas names it; the
+    ''' department store (TXD, departamental) is the customer, its store (sucursal_txd, *_LOCAL_TXD) the branch that sold, its corner the
+    ''' brand, and the *_txd, *_SB and *_ACTUAL names give the line's product, parent, season, cost, price and units).</summary>
     Friend Shared Function Ventas(Desde As Object, Hasta As Object, Filtro As Object, IdPersona As Integer, Filtro2 As Object) As DataTable
         Return Datos.Tabla("SELECT * FROM (SELECT v.*, CAST(NULL AS varchar(100)) AS departamento, CAST(NULL AS varchar(100)) AS provincia, CAST(NULL AS varchar(100)) AS zona, " &
-                           "v.sucursal AS TXD, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
+                           "v.persona AS TXD, v.persona AS departamental, v.marca AS corner_marca_txd, v.codigo_marca AS idcorner, v.sucursal AS sucursal_txd, v.idsucursal AS idsucursal_txd, " &
+                           "v.codigo_producto AS codigo_producto_txd, v.producto AS producto_txd, v.codigo_padre AS padre_txd, v.codigo_padre AS codigo_padre_txt, v.temporada AS temporada_txd, " &
+                           "v.costo_unitario AS costo_unitario_txd, v.precio_unitario AS pvp_publico, v.codigo_padre AS CODIGO_PADRE_SB, v.codigo_producto AS CODIGO_HIJO_SB, " &
+                           "v.producto AS DESC_HIJO_SB, v.codigo_producto AS SKU_TXD, v.codigo_padre AS SKU_PADRE_TXD, v.producto AS DESC_HIJO_TXD, v.idsucursal AS CODIGO_LOCAL_TXD, " &
+                           "v.sucursal AS DESC_LOCAL_TXD, v.temporada AS TEMPORADA_SB, v.temporada AS TEMPORADA_TXD, v.cantidad AS VENTA_UND_ACTUAL, v.costo_venta AS VENTA_COSTO_ACTUAL, " &
+                           "v.importe_subtotal - v.costo_venta AS CONTRIBUICION_TOTAL, CAST(EXTRACT(DAY FROM v.fecha_documento) AS int) AS DIA, CAST(EXTRACT(WEEK FROM v.fecha_documento) AS int) AS SEMANA, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd, v.costo_venta AS costo_venta2_q FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
                            " ORDER BY T1.fecha_documento, T1.idtransaccion, T1.secuencia", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1), "@p", IdPersona)
     End Function
 
@@ -35,8 +43,13 @@ Public Class VentasBI_BL
         Return Ventas(Desde, Hasta, Filtro, IdPersona, Filtro2)
     End Function
 
+    ''' <summary>The lines as Ventas gives them, with the stores' Potencial and Visitantes (0: no store traffic is recorded, as in the
+    ''' POS sales summary).</summary>
     Public Shared Function DMAnalisisXcanal(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object, ByVal IdPersona As Integer, ByVal Filtro2 As Object) As DataTable
-        Return Ventas(Desde, Hasta, Filtro, IdPersona, Filtro2)
+        Dim dt = Ventas(Desde, Hasta, Filtro, IdPersona, Filtro2)
+        dt.Columns.Add("Potencial", GetType(Decimal), "0")
+        dt.Columns.Add("Visitantes", GetType(Decimal), "0")
+        Return dt
     End Function
 
     ''' <summary>The sales analysis (AnalisisVentas): the lines between the dates, Filtro given SQL over the aliases, IdPersona (not 0) one customer.</summary>
@@ -52,9 +65,9 @@ Public Class VentasBI_BL
         Return Ventas(Desde, Hasta, Filtro, CInt(Val(If(IdPersona, 0))), Filtro2)
     End Function
 
-    ''' <summary>The customers who bought (idpersona, persona).</summary>
+    ''' <summary>The customers who bought (idpersona, persona; TXD, the department store as the sales rows name it).</summary>
     Public Shared Function DMVentas_TXDCliente() As DataTable
-        Return Datos.Tabla("SELECT DISTINCT p.idpersona, p.persona, p.numero_identidad FROM cabecera_documento c INNER JOIN persona p ON p.idpersona = c.idpersona ORDER BY p.persona")
+        Return Datos.Tabla("SELECT DISTINCT p.idpersona, p.persona, p.numero_identidad, p.persona AS TXD FROM cabecera_documento c INNER JOIN persona p ON p.idpersona = c.idpersona ORDER BY p.persona")
     End Function
 
     ''' <summary>Warehouse movements between the dates (a: movement line, b: product); Filtro is given SQL over them.</summary>

@@ -31,6 +31,35 @@ Public Class MayoristaTests
     End Function
 
     <Fact>
+    Public Sub Factura_con_el_numero_que_ofrece_su_serie_la_mueve_al_siguiente()
+        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today, .IdPersona = 3,
+            .Codigo_Moneda = "01", .Codigo_ForPag = "001", .Porc_Impuesto = 18, .Importe_Total = 118}
+        BE.Numero_Documento = Documento_Serie_BL.traerSerie("001", 1, 0).NumeroActual + 1
+        Assert.True(Documento_Transaccion_BL.Nuevo(BE) > 0)
+        Assert.Equal(BE.Numero_Documento, Documento_Serie_BL.traerSerie("001", 1, 0).NumeroActual)
+    End Sub
+
+    <Fact>
+    Public Sub Comprobante_de_percepcion_se_guarda_con_su_importe_y_se_lista()
+        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "040", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 3, .Codigo_Moneda = "01",
+            .flag_percepcion = "S", .importe_percepcion = 2.36D}
+        Dim id = Documento_Transaccion_BL.Nuevo(BE)
+        Dim fila = Documento_Transaccion_BL.Listar_Todos_Cabecera(Today, Today, "c.flag_percepcion='S'").Select("idtransaccion = " & id).Single()
+        Assert.Equal("S", fila("flag_percepcion"))
+        Assert.Equal(2.36D, CDec(fila("importe_percepcion")))
+    End Sub
+
+    <Fact>
+    Public Sub Pedido_guarda_su_TRF_de_y_el_de_suministros_se_lista_en_consignacion()
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 3, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IMPORTE_TOTAL = 118, .IDINTERFACE_PEDIDO = 3, .IDTIPO_TRANSFERENCIA = 33,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118}})}
+        Dim BL As New Pedidos_BL
+        Assert.True(BL.nuevo(BE))
+        Assert.Equal(3, BL.traerPedidoPorId(BE.IDPEDIDO).IDINTERFACE_PEDIDO)
+        Assert.Single(BL.tranferenciaPedidosComercial(Today, Today, "a.idpedido = " & BE.IDPEDIDO).Rows)
+    End Sub
+
+    <Fact>
     Public Sub Pedido_se_registra_se_envia_a_aprobar_se_aprueba_y_se_anula()
         Dim BL As New Pedidos_BL, BE = Pedido()
         Dim filtro = "a.idpedido = " & BE.IDPEDIDO
@@ -118,6 +147,15 @@ Public Class MayoristaTests
         Assert.Equal(3D, CDec(Comodato_BL.liquidacionComodato(od).Rows(0)("cantidad")))
         Assert.True(Comodato_BL.anular(id, 0))
         Assert.Equal(0, Comodato_BL.liquidacionComodato(od).Rows.Count)
+    End Sub
+
+    ''' <summary>Loans saved one after another, each with the number ComodatoEdit proposes (the series' numero_actual + 1), take consecutive numbers.</summary>
+    <Fact>
+    Public Sub Comodatos_seguidos_toman_numeros_seguidos_de_la_serie()
+        Dim nuevo = Function() Comodato_BL.traerCabeceraPorID(Comodato_BL.nuevo(New Comodato_BE With {.Codigo_documento = "033", .Serie = 1, .Idpersona = 15, .Idvendedor = 1,
+            .Fecha_emision = Today, .Numero_documento = Documento_Serie_BL.traerSerie("033", 1, 0).NumeroActual + 1})).Numero_documento
+        Dim primero = nuevo()
+        Assert.Equal(primero + 1, nuevo())
     End Sub
 
     <Fact>

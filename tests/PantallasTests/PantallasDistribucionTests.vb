@@ -1,0 +1,111 @@
+Imports TelviZo.BusinessLogic
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+
+''' <summary>Point of sale and distribution: goods in through Ingreso de Mercadería (a product picked becomes a line and Generar
+''' Guía saves it), and the analyses of distribution (100) and liquidation (101) over the guides of an order.</summary>
+Public Class PantallasDistribucionTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    ''' <summary>The POS warehouse's balance of the product (almacen_saldo).</summary>
+    Private Shared Function Saldo(ByVal Producto As String) As Decimal
+        Return CDec(If(Ejecutar("SELECT saldo FROM almacen_saldo WHERE idalmacen = 1 AND codigo_producto = @p", "@p", Producto), 0D))
+    End Function
+
+    ''' <summary>Opens the POS guide screen, picks the product in busGeneral as many times as given and the movement, and generates the guide
+    ''' (its confirmation answered Sí); the guide's glosa.</summary>
+    Private Shared Function Guia(ByVal pantalla As Form, ByVal Producto As String, ByVal Veces As Integer, ByVal Movimiento As String) As String
+        Dim glosa = pantalla.Name & " " & Now.Ticks
+        Dim responder As EventHandler = Sub(s, e)
+                                            For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                                f.Aceptar(True)
+                                            Next
+                                        End Sub
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, responder
+            t.Start()
+            Using pantalla
+                pantalla.Show()
+                For i = 1 To Veces
+                    Ctl(pantalla, "busGeneral").Codigo = Producto
+                Next
+                Ctl(pantalla, "busMovimiento").Codigo = Movimiento
+                Ctl(pantalla, "txtComentario").EditValue = glosa
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+        End Using
+        Return glosa
+    End Function
+
+    <Fact>
+    Public Sub Ingreso_de_mercaderia_agrega_el_producto_y_sube_el_stock()
+        Dim antes = Saldo("1000100002")
+        Dim glosa = Guia(New IngresoProductos, "1000100002", 2, "1")
+        Assert.Equal(2D, CDec(Ejecutar("SELECT d.cantidad FROM guia_almacen g JOIN guia_almacen_detalle d ON d.codigo_guia_almacen = g.codigo_guia_almacen " &
+                                       "WHERE g.glosa = @g AND g.tipo_mov_i_s = 'I' AND d.codigo_producto = '1000100002'", "@g", glosa)))
+        Assert.Equal(antes + 2D, Saldo("1000100002"))
+    End Sub
+
+    <Fact>
+    Public Sub Salida_de_mercaderia_agrega_el_producto_y_baja_el_stock_de_su_almacen()
+        ' The exit checks the stock that the warehouse's kardex gives (Varios_BL.ObenerStock): a goods entry of Partes brings it.
+        Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 1, .Codigo_Documento = "PI", .Fecha = Now, .Codigo_Moneda = "01",
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Cantidad = 1}})}, Nothing, Nothing, Nothing, Nothing)
+        Dim antes = Saldo("1000100002")
+        Dim glosa = Guia(New SalidaProductos, "1000100002", 1, "6")
+        Assert.Equal("1", Ejecutar("SELECT codigo_almacen FROM guia_almacen WHERE glosa = @g AND tipo_mov_i_s = 'S'", "@g", glosa))
+        Assert.Equal(antes - 1D, Saldo("1000100002"))
+    End Sub
+
+    <Fact>
+    Public Sub Comisiones_da_la_comision_del_vendedor_por_sus_ventas_al_contado()
+        Dim BE = Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10))
+        BE.Idvendedor = 3
+        DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+        Using pantalla As New Comisiones
+            pantalla.Show()
+            Ctl(pantalla, "deDesde").EditValue = Today
+            Ctl(pantalla, "deHasta").EditValue = Today
+            Ctl(pantalla, "cboVendedor").Codigo = "3"
+            pantalla.hilo_inicio()
+            pantalla.hilo_fin()
+            ' The demo jeans pay 2 a unit sold cash (producto.comision).
+            Dim unidades = CDec(Documento_Transaccion_BL.ComisionesPorVendedorPorFechas(3, Today, Today).Compute("SUM(cantidad_contado)", "comision = 2"))
+            Assert.Equal(unidades * 2D, CDec(Ctl(pantalla, "txtComisionVentaContado").EditValue))
+            Assert.True(unidades > 0D)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Analisis_de_distribucion_lista_las_guias_de_las_ordenes()
+        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA ANALISIS"})
+        OrdenDistribucion_BL.activarOD(od)
+        Dim idk = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 2, .IdMovimiento = 2, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .IdPersona = 15,
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Cantidad = 4}})}, Nothing, Nothing, Nothing, Nothing)
+        OrdenDistribucion_BL.actualizaKardexConNuevaOD(0, od, idk, "N")
+        Using pantalla As New AnalisisDistribucion
+            pantalla.Show()
+            pantalla.hilo_inicio()
+            Dim campo = Function(n As String) GetType(AnalisisDistribucion).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(pantalla)
+            Assert.Equal("", campo("msje_error"))
+            Dim filas = DirectCast(campo("TB"), DataTable).Select("iddistribucion = " & od)
+            Assert.Equal({"1. SALIDA", "3. CONSOLIDADO"}, filas.Select(Function(r) CStr(r("tipo_movimiento"))).OrderBy(Function(x) x))
+            Assert.Equal(4D, CDec(filas.First(Function(r) CStr(r("tipo_movimiento")) = "1. SALIDA")("cantidad")))
+        End Using
+        ' Análisis de Liquidación (101) takes the seller's order in state 06 from its picker.
+        Using pantalla As New AnalisisLiquidacion
+            pantalla.Show()
+            Ctl(pantalla, "cboVendedores").Codigo = "3"
+            Ctl(pantalla, "cboOrdenDistribucion").Codigo = CStr(od)
+            pantalla.hilo_inicio()
+            Dim campo = Function(n As String) GetType(AnalisisLiquidacion).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(pantalla)
+            Assert.Equal("", campo("msje_error"))
+            Assert.Equal(4D, CDec(DirectCast(campo("TB"), DataTable).Select("tipo_movimiento = '3. CONSOLIDADO'").Single()("cantidad")))
+        End Using
+    End Sub
+
+End Class
