@@ -52,8 +52,8 @@ Public Class Planeamiento_BL
             "COALESCE(MAX(pf.codigo_estado), '01') AS codigo_estado, MAX(e.estado) AS estado, 0 AS idauditoria " &
             "FROM plan p JOIN (SELECT fase FROM plan_fase WHERE idplan = @p UNION SELECT fase FROM plan_ba WHERE idplan = @p AND codigo_estado <> '05') f ON 1 = 1 " &
             "LEFT JOIN (SELECT b.*, (SELECT SUM(d.cantidad) FROM detalle_kardex d JOIN kardex k ON k.idkardex = d.idkardex JOIN producto x ON x.codigo_producto = d.codigo_producto " &
-            "WHERE x.codigo_padre = b.codigo_padre AND k.tipo_movimiento = 'I' AND k.codigo_estado <> '05') AS recibido, (SELECT SUM(d.costo_movimiento) FROM detalle_kardex d " &
-            "JOIN kardex k ON k.idkardex = d.idkardex JOIN producto x ON x.codigo_producto = d.codigo_producto WHERE x.codigo_padre = b.codigo_padre AND k.tipo_movimiento = 'I' " &
+            "WHERE x.codigo_padre = b.codigo_padre AND k.tipo_movimiento = 'E' AND k.codigo_estado <> '05') AS recibido, (SELECT SUM(d.costo_movimiento) FROM detalle_kardex d " &
+            "JOIN kardex k ON k.idkardex = d.idkardex JOIN producto x ON x.codigo_producto = d.codigo_producto WHERE x.codigo_padre = b.codigo_padre AND k.tipo_movimiento = 'E' " &
             "AND k.codigo_estado <> '05') AS costo_real, (SELECT MAX(c.idorden) FROM compras_orden_detalle c JOIN producto x ON x.codigo_producto = c.codigo_producto " &
             "WHERE x.codigo_padre = b.codigo_padre) AS idorden FROM plan_ba b WHERE b.codigo_estado <> '05') a ON a.idplan = p.idplan AND a.fase = f.fase " &
             "LEFT JOIN plan_fase pf ON pf.idplan = p.idplan AND pf.fase = f.fase LEFT JOIN estado e ON e.codigo_estado = pf.codigo_estado " &
@@ -68,7 +68,7 @@ Public Class Planeamiento_BL
 
     Public Function TraerSeguimientoBA(ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.idplan_ba, a.codigo_padre, a.nombre_estilo, a.unidades AS cantsolicitada, COALESCE((SELECT SUM(d.cantidad) FROM detalle_kardex d JOIN kardex k " &
-            "ON k.idkardex = d.idkardex JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE p.codigo_padre = a.codigo_padre AND k.tipo_movimiento = 'I' AND k.codigo_estado <> '05'), 0) " &
+            "ON k.idkardex = d.idkardex JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE p.codigo_padre = a.codigo_padre AND k.tipo_movimiento = 'E' AND k.codigo_estado <> '05'), 0) " &
             "AS cantatendida FROM plan_ba a WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " ORDER BY a.idplan_ba")
     End Function
 

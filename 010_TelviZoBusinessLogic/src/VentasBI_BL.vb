@@ -75,8 +75,14 @@ Public Class VentasBI_BL
         Return Datos.Tabla("SELECT a.*, b.producto, b.producto2, b.codigo_barras, b.codigo_padre, b.categoria, b.linea, b.sublinea, b.marca, b.temporada, b.coleccion, b.origen, " &
             "al.almacen, ad.almacen AS almacen_destino, e.empresa FROM (SELECT k.idkardex, k.idempresa, k.idalmacen, k.idalmacen_destino, k.idmovimiento, k.tipo_movimiento, k.fecha, k.glosa, " &
             "CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS doc_alm, k.idtransaccion, d.codigo_producto, " &
-            "CASE WHEN k.tipo_movimiento = 'I' THEN d.cantidad ELSE 0 END AS ingresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS salidas, " &
-            "CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END AS saldo, d.costo_movimiento FROM kardex k INNER JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
+            "CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS ingresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS salidas, " &
+            "CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END AS saldo, d.costo_movimiento, " &
+            "(SELECT m.movimiento_almacen FROM almacen_movimiento m WHERE m.idmovimiento = k.idmovimiento) AS movimiento_almacen, " &
+            "(SELECT c.documento FROM cabecera_documento c WHERE c.idtransaccion = k.idtransaccion AND k.idtransaccion <> 0) AS doc_vta, " &
+            "CASE WHEN k.tipo_movimiento = 'E' THEN k.numero_documento_factura END AS guia_ingreso, (SELECT 'OC-' || CAST(o.numero_orden AS varchar(20)) FROM compras_orden_cabecera o WHERE o.idorden = k.idorden) AS nro_oc, " &
+            "(SELECT p.persona FROM persona p WHERE p.idpersona = k.idpersona AND k.tipo_persona = 2) AS proveedor, " &
+            "(SELECT MAX(s.usuario_creacion) FROM compras_orden_detalle od JOIN compras_solicitud_cabecera s ON s.idsolicitud = od.idsolicitud WHERE od.idorden = k.idorden) AS usuario_solicitante " &
+            "FROM kardex k INNER JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
             "WHERE k.fecha >= @d AND k.fecha < @h) a LEFT JOIN (SELECT p.*, p.codigo_categoria AS idcategoria FROM producto p) b ON b.codigo_producto = a.codigo_producto " &
             "LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen ad ON ad.idalmacen = a.idalmacen_destino LEFT JOIN empresa e ON e.idempresa = a.idempresa WHERE 1 = 1" &
             Datos.Filtro(Filtro) & " ORDER BY a.fecha, a.idkardex", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1))

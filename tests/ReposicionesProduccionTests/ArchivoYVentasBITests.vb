@@ -40,6 +40,16 @@ Public Class ArchivoYVentasBITests
     End Sub
 
     <Fact>
+    Public Sub DataMart_de_movimientos_cuenta_los_ingresos_con_su_movimiento()
+        Dim p = "M" & (Now.Ticks Mod 100000000)
+        Dim id = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 1, .Codigo_Documento = "007", .Fecha = Now.AddMinutes(-1), .Codigo_Moneda = "01",
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = 7}})}, Nothing, Nothing, Nothing, Nothing)
+        Dim fila = VentasBI_BL.DMMovimiento(Today, Today, " AND a.codigo_producto = '" & p & "'").Rows(0)
+        Assert.Equal(7D, CDec(fila("ingresos")))
+        Assert.Equal("COMPRA NACIONAL", fila("movimiento_almacen"))
+    End Sub
+
+    <Fact>
     Public Sub DataMart_B2B_trae_fecha_venta_neta_y_costo()
         Dim dia = New Date(2001, 2, 3)
         Dim id = CInt(Valor("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, importe_total, " &
