@@ -100,7 +100,7 @@ Partial Public Class Tran_Orden_Compra_Edit
             Detalle.Centro_costo = IIf(IsDBNull(r("centro_costo")), "", r("centro_costo"))
             Detalle.Flag_complementario = IIf(IsDBNull(r("flag_complementarios")), "", r("flag_complementarios"))
             Detalle.Cantidad_Atendida = IIf(IsDBNull(r("cantidad_atendida")), 0, r("cantidad_atendida"))
-            Detalle.fecha_entrega = r("fecha_entrega")
+            Detalle.fecha_entrega = IIf(IsDBNull(r("fecha_entrega")), Nothing, r("fecha_entrega"))
             Detalle.Cuenta = IIf(IsDBNull(r("cuenta")), "", r("cuenta"))
             Detalle.Partida = IIf(IsDBNull(r("partida")), "", r("partida"))
             Detalle.idproyecto = IIf(IsDBNull(r("idproyecto")), 0, r("idproyecto"))

@@ -24,11 +24,14 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
-    ''' <summary>Editar on a saved order shows its area (a cost centre) and requester, which Grabar asks for; the list shows the area's name.</summary>
+    ''' <summary>Editar on a saved order shows its area (a cost centre) and requester, which Grabar asks for; the list shows the area's name.
+    ''' A line saved with no delivery date of its own (none picked in the products dialog) goes into the order Grabar saves.</summary>
     <Fact>
     Public Sub OrdenEditadaTraeAreaYSolicitante()
         Dim orden As New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
-            .area_trabajo = "1", .Solicitante = "ADMIN", .Local_Exterior = "L", .Detalles = New List(Of Compra_Orden_BE.DetalleBE)}
+            .area_trabajo = "1", .Solicitante = "ADMIN", .Local_Exterior = "L", .Detalles = New List(Of Compra_Orden_BE.DetalleBE) From {New Compra_Orden_BE.DetalleBE With {
+                .Codigo_Producto = "1000100001", .Descripcion_Articulo = "JEAN CLASICO AZUL 30", .Marca = "", .Obs = "", .Cantidad = 1, .Precio_Unitario = 25, .Precio_Total = 25,
+                .Codigo_UniMed = "01", .idalmacen = 1}}}
         Dim id = Compra_Orden_BL.Nuevo(orden, Nothing, Nothing)
         Assert.Equal("CENTROS DE COSTO GENERALES", Compra_Orden_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idorden = " & id).Rows(0)("area_trabajo"))
         Using pantalla As New Tran_Orden_Compra_Edit
@@ -36,6 +39,7 @@ Public Class PantallasComprasInventarioTests
             pantalla.Show()
             Assert.Equal("1", CStr(Ctl(pantalla, "cboAreaTrabajo").Codigo))
             Assert.Equal("ADMIN", CStr(Ctl(pantalla, "busUsuario").Codigo))
+            Assert.True(pantalla.Grabar_Orden_Compra())
         End Using
     End Sub
 

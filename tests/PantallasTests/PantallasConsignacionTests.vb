@@ -25,7 +25,9 @@ Public Class PantallasConsignacionTests
                                         End Sub
         ' The line dialog refuses a product with no stock in the warehouse (almacen_saldo): the test brings its own.
         Ejecutar("INSERT INTO almacen_saldo (idalmacen, codigo_producto, saldo) VALUES (1, '1000100001', 0) ON CONFLICT DO NOTHING")
-        Ejecutar("UPDATE almacen_saldo SET saldo = saldo + 2 WHERE idalmacen = 1 AND codigo_producto = '1000100001'")
+        ' Sales of the shared database may have left the balance below zero: the test lifts it to its 2 and puts it back.
+        Dim saldo = CDec(Ejecutar("SELECT saldo FROM almacen_saldo WHERE idalmacen = 1 AND codigo_producto = '1000100001'"))
+        Ejecutar("UPDATE almacen_saldo SET saldo = 2 WHERE idalmacen = 1 AND codigo_producto = '1000100001'")
         Try
             Using t As New Timer With {.Interval = 200}
                 AddHandler t.Tick, responder
@@ -44,12 +46,9 @@ Public Class PantallasConsignacionTests
             Assert.True(CDec(Ejecutar("SELECT importe_impuesto FROM detalle_kardex WHERE idkardex = @id", "@id", id)) > 0D)
             Assert.Equal(0D, CDec(Ejecutar("SELECT importe_total - importe_subtotal - importe_impuesto FROM detalle_kardex WHERE idkardex = @id", "@id", id)))
         Finally
-            ' Saving took the line's quantity out of the balance: the test gives it back with its own 2.
-            Ejecutar("UPDATE almacen_saldo SET saldo = saldo + COALESCE((SELECT SUM(d.cantidad) FROM detalle_kardex d JOIN kardex k ON k.idkardex = d.idkardex " &
-                     "WHERE k.glosa = @g AND k.idalmacen = 1 AND d.codigo_producto = '1000100001'), 0) WHERE idalmacen = 1 AND codigo_producto = '1000100001'", "@g", glosa)
             Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE glosa = @g)", "@g", glosa)
             Ejecutar("DELETE FROM kardex WHERE glosa = @g", "@g", glosa)
-            Ejecutar("UPDATE almacen_saldo SET saldo = saldo - 2 WHERE idalmacen = 1 AND codigo_producto = '1000100001'")
+            Ejecutar("UPDATE almacen_saldo SET saldo = @s WHERE idalmacen = 1 AND codigo_producto = '1000100001'", "@s", saldo)
         End Try
     End Sub
 
