@@ -150,7 +150,7 @@ Public Class PantallasFTests
             End Using
             Using letras As New Tran_Documento_Letra_X_Cobrar
                 letras.Show()
-                Assert.Single(Tabla(letras, "GridControl1").Select("idcredito = " & idr))
+                Assert.Single(Tabla(letras, "GridControl2").Select("idcredito = " & idr))
             End Using
         Finally
             Ejecutar("DELETE FROM compensacion WHERE idcompensacion = @id", "@id", idc)

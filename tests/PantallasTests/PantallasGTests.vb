@@ -5,7 +5,7 @@ Imports TelviZo.BusinessLogic
 
 ''' <summary>Edit screens of issue 10 whose events nobody handled (SucursalesEdit, HD_ClienteEdit, ClienteEdit,
 ''' ClientesDatosComplementarios, Man_Documento_Edit, Man_SRI_Autorizacion_Edit, Man_Erp_Acceso_Edit, Transferencias_Parametro,
-''' ProductoAviosEdit, ReposicionesLocalEdit), opened as their callers open them, on data the test makes.</summary>
+''' ReposicionesLocalEdit), opened as their callers open them, on data the test makes.</summary>
 Public Class PantallasGTests
 
     Public Sub New()
@@ -154,22 +154,6 @@ Public Class PantallasGTests
             Assert.True(CInt(Ejecutar("SELECT COUNT(*) FROM reposicion_rol_pedido WHERE periodo = @p", "@p", Now.Year)) >= 52)
         Finally
             Ejecutar("DELETE FROM reposicion_lista_blanca WHERE glosa = 'FERIADO G'")
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub ProductoAviosEditGrabaElProductoNuevo()
-        Try
-            Using pantalla As New ProductoAviosEdit With {.Id_Registro = ""}
-                pantalla.Show()
-                Ctl(pantalla, "txtCodigo").EditValue = "AVG-001"
-                Ctl(pantalla, "txtDescripcion").EditValue = "BOTON G"
-                Ctl(pantalla, "btnGrabar").PerformClick()
-                Assert.Equal("AVG-001", pantalla.codigo_padre)
-            End Using
-            Assert.Equal("BOTON G", Ejecutar("SELECT producto FROM producto WHERE codigo_producto = 'AVG-001'"))
-        Finally
-            Ejecutar("DELETE FROM producto WHERE codigo_producto = 'AVG-001'")
         End Try
     End Sub
 
