@@ -36,6 +36,18 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(resumen, doc.GetElementsByTagName("DigestValue", "http://www.w3.org/2000/09/xmldsig#")(0).InnerText)
     End Sub
 
+    ''' <summary>The quick sale's customer dialog (Man_Cliente_Edit at the height of 340 that VentaRapidaRetail.Cliente gives it): the
+    ''' e-mail that its Grabar asks for stays in sight above the bar.</summary>
+    <Fact>
+    Public Sub Cliente_de_venta_rapida_muestra_el_correo_que_pide()
+        Using pantalla As New Man_Cliente_Edit With {.ventaRapida = True, .Height = 340}
+            pantalla.Show()
+            Dim correo As Control = Ctl(pantalla, "txtEmail")
+            Assert.True(correo.Height > 0)
+            Assert.True(correo.Bottom <= CType(Ctl(pantalla, "barDockControlBottom"), Control).Top)
+        End Using
+    End Sub
+
     ''' <summary>A new loan of assets (Comodato > Nuevo) and the asset form: header fields with their captions above the grid, the bar on its dock.</summary>
     <Fact>
     Public Sub Comodato_y_activo_muestran_la_cabecera_y_su_barra()

@@ -289,6 +289,14 @@ namespace DevExpress.XtraEditors
         }
 
         public override bool ReadOnly { get => base.ReadOnly; set { base.ReadOnly = value; if (Box != null) Box.ReadOnly = value; } }
+
+        /// <summary>As in the editor it stands in for, a one-line editor of AutoHeight keeps its height when its anchors
+        /// stretch or shrink it (the layout sets no bounds): a form made shorter than its design leaves it in sight.</summary>
+        protected override void SetBoundsCore(int x, int y, int width, int height, BoundsSpecified specified)
+        {
+            if (specified == BoundsSpecified.None && !(this is MemoEdit) && base.Properties.AutoHeight) height = Height;
+            base.SetBoundsCore(x, y, width, height, specified);
+        }
     }
 
     public class MemoEdit : TextEdit
