@@ -14,11 +14,11 @@ Public Class Help_Desk_BL
     End Function
 
     ''' <summary>Queue rows per store, queue and state (IPTIENDA, SUCURSAL, queue, estado, cantidad); Filtro is given SQL
-    ''' over fecha (the day), MARCA and IPTIENDA.</summary>
+    ''' over fecha (the day), MARCA (the brand's id, as the brand list hands it) and IPTIENDA.</summary>
     Public Shared Function Listar_Colas(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT IPTIENDA, SUCURSAL, queue, estado, COUNT(*) AS cantidad FROM (SELECT t.iptienda AS IPTIENDA, s.sucursal AS SUCURSAL, m.marca AS MARCA, " &
+        Return Datos.Tabla("SELECT IPTIENDA, SUCURSAL, queue, estado, COUNT(*) AS cantidad FROM (SELECT t.iptienda AS IPTIENDA, s.sucursal AS SUCURSAL, t.codigo_marca AS MARCA, " &
                            "q.queue, q.estado, CAST(q.fecha AS date) AS fecha FROM torberio_queue.dbo.QUEUE_MQ q JOIN hd_tienda t ON CAST(t.idsucursal AS varchar(40)) = q.IDMESSAGE " &
-                           "LEFT JOIN m_sucursales s ON s.idsucursal = t.idsucursal LEFT JOIN marca m ON m.codigo_marca = t.codigo_marca WHERE q.estado <> '42') x WHERE 1 = 1" &
+                           "LEFT JOIN m_sucursales s ON s.idsucursal = t.idsucursal WHERE q.estado <> '42') x WHERE 1 = 1" &
                            Datos.Filtro(Filtro) & " GROUP BY IPTIENDA, SUCURSAL, queue, estado ORDER BY SUCURSAL, queue")
     End Function
 

@@ -36,7 +36,8 @@ Public Class HelpDeskTests
     Public Sub Info_enviada_a_las_tiendas_se_ve_en_el_monitor_de_colas_del_dia()
         Help_Desk_BL.EnviarInfoTienda()
         Dim hoy = Today.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
-        Dim colas = Help_Desk_BL.Listar_Colas(" fecha BETWEEN '" & hoy & "' AND '" & hoy & "'")
+        ' As the monitor's x Marca mode builds it: the day and the brand's id that the brand list hands on.
+        Dim colas = Help_Desk_BL.Listar_Colas(" fecha BETWEEN '" & hoy & "' AND '" & hoy & "' and MARCA='1'")
         Assert.NotEmpty(colas.Select("IPTIENDA = '127.0.0.1' AND queue LIKE 'info_tienda%' AND estado = '09' AND cantidad > 0"))
     End Sub
 
