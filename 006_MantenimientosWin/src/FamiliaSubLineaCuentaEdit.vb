@@ -119,6 +119,8 @@ Public Class FamiliaSubLineaCuentaEdit
                 ' With no account row the pickers keep their designer Codigo of Nothing, so saving
                 ' is refused until a plan year is picked.
                 If TB.Rows.Count > 0 Then
+                    ' An account is in the plan once a year: the pickers find the saved accounts in the saved plan (year).
+                    For Each c As UC_Buscador_Nuevo In New UC_Buscador_Nuevo() {cboCuentaVenta, cboCuentaCompra, cboCuentaActivo, cboCuentaGasto, cboCuentaCosto} : c.Filtro = "a.idplancontable=" & Val(TB.Rows(0).Item("idplancontable")) : Next
                     cboCuentaVenta.Codigo = TB.Rows(0).Item("cuenta_venta")
                     cboCuentaCompra.Codigo = TB.Rows(0).Item("cuenta_compra")
                     cboCuentaActivo.Codigo = TB.Rows(0).Item("cuenta_activo")

@@ -198,4 +198,15 @@ Public Class PantallasFTests
         End Try
     End Sub
 
+    ''' <summary>Cuentas de familias (322), Editar on a category: its saved accounts show, though each is in the plan once a year.</summary>
+    <Fact>
+    Public Sub CuentasDeUnaCategoriaSeVenAlEditar()
+        Using F As New FamiliaCategoriaCuentasEdit
+            F.Id_Registro = "1"
+            F.Show()
+            Assert.Equal(Ejecutar("SELECT p.descripcion FROM familia_categoria f JOIN plan_contable p ON p.cuenta = f.cuenta_venta AND p.idplancontable = f.idplancontable WHERE f.idcategoria = 1"),
+                         Ctl(F, "cboCuentaVenta").popTexto.EditValue)
+        End Using
+    End Sub
+
 End Class
