@@ -48,6 +48,17 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>The quick sale's payment dialog (VentaRapidaRetailFormaPago as VentaRapidaRetail.Cobrar opens it) offers the gift card
+    ''' with the shipped settings.</summary>
+    <Fact>
+    Public Sub Cobro_de_venta_rapida_ofrece_la_gift_card()
+        Using pantalla As New VentaRapidaRetailFormaPago With {.Cambiar_FPV = True, .Flag_Venta_Rapida = True, .S_Total = 10,
+                .Tabla_FPV = TelviZo.BusinessLogic.DocumentoVenta_BL.Listar_Todos_Movimientos(0, Date.MinValue, Date.MinValue)}
+            pantalla.Show()
+            Assert.True(CType(Ctl(pantalla, "btnGiftCard"), Control).Enabled)
+        End Using
+    End Sub
+
     ''' <summary>A new loan of assets (Comodato > Nuevo) and the asset form: header fields with their captions above the grid, the bar on its dock.</summary>
     <Fact>
     Public Sub Comodato_y_activo_muestran_la_cabecera_y_su_barra()
