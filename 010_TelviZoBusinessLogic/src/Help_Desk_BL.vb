@@ -43,12 +43,15 @@ Public Class Help_Desk_BL
         TraerVersionesTiendas()
     End Sub
 
-    ''' <summary>One row per store: terminal, brand, version, last sale and queue rows pending.</summary>
+    ''' <summary>One row per store: terminal, brand, version, last sale, queue rows pending, and today's export packages that went
+    ''' out to the stores (_DIARIO_01 .. _MOTORES_05: ENVIADO when Export Info Tiendas logged its file ..._DIARIO_01.zip).</summary>
     Public Shared Function VerRptTiendas() As DataTable
-        Return Datos.Tabla("SELECT t.iptienda AS IPTIENDA, t.tienda AS TIENDA, m.marca AS MARCA, v.version AS VERSION, v.fecha AS FECHA_VERSION, " &
+        Dim envios = String.Concat({"DIARIO_01", "DIARIO_02", "DIARIO_03", "MOTORES_01", "MOTORES_02", "MOTORES_03", "MOTORES_04", "MOTORES_05"}.Select(
+            Function(n) "(SELECT CASE WHEN COUNT(*) > 0 THEN 'ENVIADO' END FROM torberio_faro.dbo.EXPORT_DATA_FECHAS_ARCHIVOS f WHERE f.FECHA = @hoy AND f.ARCHIVO LIKE '%_" & n & ".zip') AS _" & n & ", "))
+        Return Datos.Tabla("SELECT t.iptienda AS IPTIENDA, t.tienda AS TIENDA, m.marca AS MARCA, v.version AS VERSION, v.fecha AS FECHA_VERSION, " & envios &
                            "(SELECT MAX(c.fecha_documento) FROM cabecera_documento c WHERE c.idsucursal = t.idsucursal) AS ULTIMA_VENTA, " &
                            "(SELECT COUNT(*) FROM torberio_queue.dbo.QUEUE_MQ q WHERE q.IDMESSAGE = CAST(t.idsucursal AS varchar(40)) AND q.estado = '09') AS COLAS_PENDIENTES " &
-                           "FROM hd_tienda t LEFT JOIN hd_version_tienda v ON v.iptienda = t.iptienda LEFT JOIN marca m ON m.codigo_marca = t.codigo_marca ORDER BY t.tienda")
+                           "FROM hd_tienda t LEFT JOIN hd_version_tienda v ON v.iptienda = t.iptienda LEFT JOIN marca m ON m.codigo_marca = t.codigo_marca ORDER BY t.tienda", "@hoy", Today.ToString("yyyyMMdd"))
     End Function
 
     ''' <summary>Queues the store information (its store row) to every terminal.</summary>
