@@ -5,7 +5,7 @@ Public Class DespachoDistribucion_BL
 
     ''' <summary>Units received from purchases and production (entries that are not returns).</summary>
     Public Function Llenar1(ByVal FechaIni As Date, ByVal FechaFin As Date) As Decimal
-        Return Suma("SUM(d.cantidad)", "k.tipo_movimiento = 'I' AND COALESCE(k.idkardex_referencia, 0) = 0 AND COALESCE(k.idkardex_origen, 0) = 0", FechaIni, FechaFin)
+        Return Suma("SUM(d.cantidad)", "k.tipo_movimiento = 'E' AND COALESCE(k.idkardex_referencia, 0) = 0 AND COALESCE(k.idkardex_origen, 0) = 0", FechaIni, FechaFin)
     End Function
 
     ''' <summary>Units returned by customers (entries referring to an earlier exit).</summary>
@@ -73,7 +73,7 @@ Public Class DespachoDistribucion_BL
         Return Pedido("SUM(CASE WHEN p.fecha_vencimiento <= @fin THEN d.cantidad - d.cantidad_atendida ELSE 0 END)", FechaIni, FechaFin)
     End Function
 
-    Private Const Devolucion As String = "k.tipo_movimiento = 'I' AND COALESCE(k.idkardex_referencia, 0) <> 0 AND COALESCE(k.idkardex_origen, 0) = 0"
+    Private Const Devolucion As String = "k.tipo_movimiento = 'E' AND COALESCE(k.idkardex_referencia, 0) <> 0 AND COALESCE(k.idkardex_origen, 0) = 0"
     Private Const Tiendas As String = "k.tipo_movimiento = 'S' AND COALESCE(k.idalmacen_destino, 0) <> 0"
     Private Const Rutas As String = "k.tipo_movimiento = 'S' AND k.iddistribucion <> 0"
 

@@ -117,6 +117,14 @@ Public Class MayoristaTests
         Assert.False(OrdenDistribucion_BL.anular(od, 0))
     End Sub
 
+    <Fact>
+    Public Sub Tablero_de_despacho_cuenta_las_unidades_recibidas()
+        Dim antes = New DespachoDistribucion_BL().Llenar1(Today, Today)
+        Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 2, .IdMovimiento = 1, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .IdPersona = 3,
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 3}})}, Nothing, Nothing, Nothing, Nothing)
+        Assert.Equal(antes + 3D, New DespachoDistribucion_BL().Llenar1(Today, Today))
+    End Sub
+
     ''' <summary>A letter of exchange of 118 to the business customer 15 (it has no payment form); its id.</summary>
     Private Shared Function Letra() As Integer
         Return Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "035", .Numero_Serie = 1, .Fecha_Documento = Today,
