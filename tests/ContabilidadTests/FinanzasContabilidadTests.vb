@@ -26,7 +26,7 @@ Public Class FinanzasContabilidadTests
     <Fact>
     Public Sub Ventas_por_contabilizar_llegan_sin_marcar_y_con_su_periodo()
         Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today,
-            .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 118,
+            .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 118,
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 2,
             .Precio_Unitario = 59, .Importe_Total = 118}})}, Nothing, Nothing, Nothing, Nothing, Nothing)
         Dim ventas = Documento_Transaccion_BL.Listar_Todos_Cabecera(New Date(2000, 1, 1), New Date(2100, 1, 1), "c.flag_venta='S'")

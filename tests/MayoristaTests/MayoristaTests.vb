@@ -9,7 +9,7 @@ Public Class MayoristaTests
     ''' <summary>A one-line credit invoice to customer 3 (as the invoicing screens fill it), on the distribution order given.</summary>
     Private Shared Function Factura(Optional ByVal IdDistribucion As Integer = 0, Optional ByVal IdPedido As Integer = 0) As Integer
         Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
-            .IdPersona = 3, .Codigo_Moneda = "01", .Codigo_ForPag = "003", .Porc_Impuesto = 18, .Importe_SubTotal = 100, .Importe_IGV = 18, .Importe_Total = 118,
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .Porc_Impuesto = 18, .Importe_SubTotal = 100, .Importe_IGV = 18, .Importe_Total = 118,
             .IdDistribucion = IdDistribucion, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {
             .Codigo_Producto = "1000100001", .Cantidad = 2, .Precio_Unitario = 59, .Importe_SubTotal = 100, .Importe_Impuesto = 18, .Importe_Total = 118, .idpedido = IdPedido}})}
         Dim id = Documento_Transaccion_BL.Nuevo(BE, Nothing, Nothing, Nothing, Nothing, Nothing)
@@ -33,7 +33,7 @@ Public Class MayoristaTests
     <Fact>
     Public Sub Factura_con_el_numero_que_ofrece_su_serie_la_mueve_al_siguiente()
         Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today, .IdPersona = 3,
-            .Codigo_Moneda = "01", .Codigo_ForPag = "001", .Porc_Impuesto = 18, .Importe_Total = 118}
+            .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "001", .Porc_Impuesto = 18, .Importe_Total = 118}
         BE.Numero_Documento = Documento_Serie_BL.traerSerie("001", 1, 0).NumeroActual + 1
         Assert.True(Documento_Transaccion_BL.Nuevo(BE) > 0)
         Assert.Equal(BE.Numero_Documento, Documento_Serie_BL.traerSerie("001", 1, 0).NumeroActual)
@@ -41,7 +41,7 @@ Public Class MayoristaTests
 
     <Fact>
     Public Sub Comprobante_de_percepcion_se_guarda_con_su_importe_y_se_lista()
-        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "040", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 3, .Codigo_Moneda = "01",
+        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "040", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
             .flag_percepcion = "S", .importe_percepcion = 2.36D}
         Dim id = Documento_Transaccion_BL.Nuevo(BE)
         Dim fila = Documento_Transaccion_BL.Listar_Todos_Cabecera(Today, Today, "c.flag_percepcion='S'").Select("idtransaccion = " & id).Single()
@@ -120,7 +120,7 @@ Public Class MayoristaTests
     ''' <summary>A letter of exchange of 118 to the business customer 15 (it has no payment form); its id.</summary>
     Private Shared Function Letra() As Integer
         Return Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "035", .Numero_Serie = 1, .Fecha_Documento = Today,
-            .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 15, .Codigo_Moneda = "01", .Importe_Total = 118})
+            .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 15, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 118})
     End Function
 
     <Fact>

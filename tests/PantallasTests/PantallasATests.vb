@@ -11,7 +11,7 @@ Public Class PantallasATests
 
     Private Shared Function Documento(importe As Decimal) As Integer
         Return CInt(Ejecutar("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, " &
-                             "nombre, importe_total, codigo_moneda, codigo_estado, flag_pos) VALUES (1, 1, '01', 1, 88, 'F001-88', @f, 'CLIENTE PRUEBA', @i, '01', '01', 'N') " &
+                             "nombre, importe_total, codigo_moneda, tipo_cambio, codigo_estado, flag_pos) VALUES (1, 1, '01', 1, 88, 'F001-88', @f, 'CLIENTE PRUEBA', @i, '01', 3.75, '01', 'N') " &
                              "RETURNING idtransaccion", "@f", New Date(2001, 5, 10), "@i", importe))
     End Function
 

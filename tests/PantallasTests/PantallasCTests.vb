@@ -127,8 +127,8 @@ Public Class PantallasCTests
         Ejecutar("INSERT INTO configuracion_consignacion (idpersona, idalmacen, codigo_estado) VALUES (@p, @a, '01')", "@p", persona, "@a", alm)
         Dim ids As New List(Of Integer)
         For Each f In {New Date(2001, 6, 10), New Date(2001, 7, 2)}
-            Dim t = CInt(Ejecutar("INSERT INTO cabecera_documento (idempresa, idsucursal, idalmacen, codigo_documento, numero_serie, numero_documento, fecha_documento, importe_total, codigo_estado) " &
-                                  "VALUES (1, 1, @a, '03', 1, 5, @f, 50, '01') RETURNING idtransaccion", "@a", alm, "@f", f))
+            Dim t = CInt(Ejecutar("INSERT INTO cabecera_documento (idempresa, idsucursal, idalmacen, codigo_documento, numero_serie, numero_documento, fecha_documento, importe_total, tipo_cambio, codigo_estado) " &
+                                  "VALUES (1, 1, @a, '03', 1, 5, @f, 50, 3.75, '01') RETURNING idtransaccion", "@a", alm, "@f", f))
             Ejecutar("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, importe_total, importe_descuento) VALUES (@t, 1, 'HC-A', 'PRODUCTO HC', 2, 50, 5)", "@t", t)
             ids.Add(t)
         Next

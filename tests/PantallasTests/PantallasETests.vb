@@ -64,7 +64,7 @@ Public Class PantallasETests
     Private Shared Function NuevoDocumento(codigo As String) As Integer
         Dim numero = New Random().Next(100000, 999999)
         Ejecutar("INSERT INTO cabecera_documento (codigo_documento, numero_serie, numero_documento, documento, " &
-                 "fecha_documento, importe_total, codigo_estado, flag_docmanual) VALUES (@c, 7, @n, @d, CURRENT_TIMESTAMP, 50, '09', 'S')",
+                 "fecha_documento, importe_total, tipo_cambio, codigo_estado, flag_docmanual) VALUES (@c, 7, @n, @d, CURRENT_TIMESTAMP, 50, 3.75, '09', 'S')",
                  "@c", codigo, "@n", numero, "@d", "007-" & numero.ToString("0000000"))
         Return numero
     End Function

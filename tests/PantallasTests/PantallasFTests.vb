@@ -26,7 +26,7 @@ Public Class PantallasFTests
     ''' <summary>A sale (header and one line of the product) on the day; returns its id.</summary>
     Private Shared Function Venta(dia As Date, codigo As String, cantidad As Decimal, total As Decimal) As Integer
         Dim id = CInt(Ejecutar("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, " &
-                               "nombre, importe_total, codigo_estado) VALUES (1, 1, '03', 1, 77, 'B001-77', @f, 'CLIENTE PRUEBA', @t, '12') RETURNING idtransaccion", "@f", dia, "@t", total))
+                               "nombre, importe_total, tipo_cambio, codigo_estado) VALUES (1, 1, '03', 1, 77, 'B001-77', @f, 'CLIENTE PRUEBA', @t, 3.75, '12') RETURNING idtransaccion", "@f", dia, "@t", total))
         Ejecutar("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, precio_unitario, importe_subtotal, importe_total) " &
                  "VALUES (@id, 1, @c, 'PRODUCTO PRUEBA', @q, 1, @t, @t)", "@id", id, "@c", codigo, "@q", cantidad, "@t", total)
         Return id

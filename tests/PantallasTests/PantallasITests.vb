@@ -36,7 +36,7 @@ Public Class PantallasITests
     <Fact>
     Public Sub PercepcionesEditAgregaElDocumentoYLoGuardaConSuPercepcion()
         Dim doc = CInt(Ejecutar("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, " &
-                                "nombre, importe_total, codigo_moneda, codigo_estado, flag_pos) VALUES (1, 1, '01', 1, 89, 'F001-89', @f, 'CLIENTE PRUEBA', 1000, '01', '01', 'N') " &
+                                "nombre, importe_total, codigo_moneda, tipo_cambio, codigo_estado, flag_pos) VALUES (1, 1, '01', 1, 89, 'F001-89', @f, 'CLIENTE PRUEBA', 1000, '01', 3.75, '01', 'N') " &
                                 "RETURNING idtransaccion", "@f", New Date(2001, 5, 10)))
         ' PercepcionesAdd is a dialog: when it shows, the document is searched and chosen as a user does.
         Dim elegir As EventHandler = Sub(s, e)

@@ -12,7 +12,7 @@ Public Class PantallasMTests
     <Fact>
     Public Sub EstadoCuentaMuestraLaVentaConSuPagoEnEfectivo()
         Dim id = CInt(Ejecutar("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, nombre, " &
-                               "importe_total, codigo_moneda, codigo_estado, codigo_banco, cuenta_banco) VALUES (1, 1, '03', 1, 77, 'B001-77', @f, 'CLIENTE ESTADO', 42.5, '01', '12', " &
+                               "importe_total, codigo_moneda, tipo_cambio, codigo_estado, codigo_banco, cuenta_banco) VALUES (1, 1, '03', 1, 77, 'B001-77', @f, 'CLIENTE ESTADO', 42.5, '01', 3.75, '12', " &
                                "'01', '0001') RETURNING idtransaccion", "@f", Today))
         Try
             Ejecutar("UPDATE cabecera_documento SET codigo_movimiento_caja = idtransaccion WHERE idtransaccion = @id", "@id", id)

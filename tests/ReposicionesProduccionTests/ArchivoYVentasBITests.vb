@@ -53,7 +53,7 @@ Public Class ArchivoYVentasBITests
     Public Sub DataMart_B2B_trae_fecha_venta_neta_y_costo()
         Dim dia = New Date(2001, 2, 3)
         Dim id = CInt(Valor("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, importe_total, " &
-                            "codigo_moneda, codigo_estado, idpersona) VALUES (1, 1, '03', 1, 7, 'B001-7', @f, 59, '01', '12', 15) RETURNING idtransaccion", "@f", dia))
+                            "codigo_moneda, tipo_cambio, codigo_estado, idpersona) VALUES (1, 1, '03', 1, 7, 'B001-7', @f, 59, '01', 3.75, '12', 15) RETURNING idtransaccion", "@f", dia))
         Try
             Valor("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, precio_unitario, importe_subtotal, importe_impuesto, importe_total, " &
                   "costo_unitario) VALUES (@id, 1, 'B2B-1', 'PRODUCTO B2B', 2, 29.5, 50, 9, 59, 20)", "@id", id)
