@@ -92,7 +92,7 @@ Public Class Documento_BL
     ''' <summary>Reasons of the document type (codigo_motivo, motivo, abreviado, flag_predeterminado, codigo_estado ...);
     ''' Filtro is given SQL.</summary>
     Public Shared Function traerMotivos(ByVal Codigo_Documento As String, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT " & ColumnasMotivo & " FROM documento_motivo WHERE codigo_documento = @c" & Datos.Filtro(Filtro) &
+        Return Datos.Tabla("SELECT " & ColumnasMotivo & ", flag_consignacion AS flag_consignaciones FROM documento_motivo WHERE codigo_documento = @c" & Datos.Filtro(Filtro) &
                            " ORDER BY flag_predeterminado DESC, codigo_motivo", "@c", Codigo_Documento)
     End Function
 

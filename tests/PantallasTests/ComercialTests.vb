@@ -211,4 +211,15 @@ Public Class ComercialTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DocumentoDeVentaNuevoSinDocumentoMarcaYDesmarcaConsignacionYMuestraSusLineas()
+        Using pantalla As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "", .Flag_consignacion = "N"}
+            pantalla.Show()
+            Ctl(pantalla, "chkConsignacion").EditValue = "S"
+            Ctl(pantalla, "chkConsignacion").EditValue = "N"
+            Assert.Equal("S", Ctl(pantalla, "chAfectaInventario").EditValue)
+            Assert.NotNull(Ctl(pantalla, "gvDetalle").Columns("cantidad"))
+        End Using
+    End Sub
+
 End Class
