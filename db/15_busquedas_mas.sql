@@ -44,7 +44,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (5094, 'partida', 'descripcion', 'Partidas', 'SELECT a.* FROM m_partidas a WHERE a.codigo_estado = ''01'''),
     (5095, 'codigo_concepto', 'descripcion', 'Conceptos', 'SELECT a.codigo_concepto, a.descripcion FROM concepto_contable a WHERE a.codigo_estado = ''01'''),
     (5096, 'cuenta', 'descripcion', 'Plan contable', 'SELECT a.cuenta, a.descripcion, a.anio, a.idplancontable, a.idempresa, a.flag_ultimonivel, a.flag_automatico, a.anexo_obligatorio, a.idtipoanexo, a.cc_obligatorio, a.fecven_obligatorio, a.flag_requiere_responsable FROM plan_contable a WHERE a.codigo_estado = ''01'''),
-    (5097, 'codigo_producto', 'producto', 'Productos', 'SELECT * FROM busqueda_producto a'),
+    (5097, 'codigo_producto', 'producto', 'Productos', 'SELECT a.*, w.idalmacen FROM busqueda_producto a CROSS JOIN almacen w'),
     (5098, 'idpersona', 'persona', 'Clientes', 'SELECT * FROM busqueda_persona a WHERE a.tipo_persona = 1'),
     (5099, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
     (5100, 'codigo_producto', 'producto', 'Productos', 'SELECT * FROM busqueda_producto a'),

@@ -1,5 +1,6 @@
 ' The bar and buttons of the Ecuador sale, joined to the methods the class holds: [F1] adds a line and [F2] edits the
 ' focused one in the line dialog (No_Registrado), [F3] takes the focused line out, Grabar Venta saves.
+Imports TelviZo.BusinessLogic
 Partial Public Class Tran_Documento_Venta_Ecuador_Edit
 
     Private Sub btnNuevo_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNuevo.ItemClick
@@ -40,6 +41,23 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
 
     Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles cmdSalir.Click
         Close()
+    End Sub
+
+    ' The channels (SRI authorisations) of the chosen document, as an existing sale loads them; the chosen one gives the
+    ' establishment, emission point, branch and cost centre.
+    Private Sub busDocumento_Actualizado(Valor As String) Handles busDocumento.Actualizado
+        TB_Referencia = SRI_Autorizacion_BL.Lista_CB(busDocumento.Codigo)
+        cbReferencia.Properties.DataSource = TB_Referencia
+    End Sub
+
+    Private Sub cbReferencia_EditValueChanged(sender As Object, e As EventArgs) Handles cbReferencia.EditValueChanged
+        If _Id_Registro <> 0 OrElse TB_Referencia Is Nothing Then Exit Sub
+        For Each fila As DataRow In TB_Referencia.Select("autorizacion='" & cbReferencia.EditValue & "'")
+            txtEstablecimiento.EditValue = fila("establecimiento")
+            txtPuntoEmision.EditValue = fila("punto_emision")
+            centro_costo = fila("centro_costo")
+            idSucursal = fila("idsucursal")
+        Next
     End Sub
 
 End Class

@@ -84,7 +84,9 @@ Public Class Documento_Transaccion_BL
                            "a.flag_inafecto, a.costo_unitario, a.idtransaccion_percepcion, r.documento, r.fecha_documento, a.porc_percepcion, a.importe_percepcion, " &
                            "(SELECT lc.cuenta_vta FROM linea_contable_cuenta lc JOIN cabecera_documento h ON h.idtransaccion = a.idtransaccion WHERE lc.tipo_producto = p.tipo_producto " &
                            "AND lc.idplancontable = (SELECT MAX(pc.idplancontable) FROM plan_contable pc WHERE pc.anio = EXTRACT(YEAR FROM h.fecha_documento))) AS cuenta_vta, " &
-                           "CAST(NULL AS varchar(20)) AS cuenta FROM detalle_documento a " &
+                           "CAST(NULL AS varchar(20)) AS cuenta, a.codigo_producto AS codigo, COALESCE(a.producto, p.producto) AS descripcion, CAST('PRODUCTO' AS varchar(20)) AS tipo, " &
+                           "CAST(NULL AS varchar(20)) AS partida, 0 AS codigo_concepto, CAST('' AS varchar(20)) AS mensualidad, 0 AS anio_afiliado, 0 AS mes_afiliado, CAST('' AS varchar(20)) AS placa_afiliado " &
+                           "FROM detalle_documento a " &
                            "LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto LEFT JOIN cabecera_documento r ON r.idtransaccion = a.idtransaccion_percepcion WHERE a.idtransaccion = @id ORDER BY a.secuencia",
                            "@id", CInt(Val(If(IdTransaccion, 0))))
     End Function

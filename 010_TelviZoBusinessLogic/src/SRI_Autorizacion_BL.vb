@@ -2,8 +2,9 @@
 Public Class SRI_Autorizacion_BL
 
     Private Const Columnas As String = "SELECT a.idautorizacion, a.idempresa, a.codigo_documento, d.documento, a.numero_serie, LPAD(CAST(a.numero_serie AS varchar(3)), 3, '0') AS establecimiento, " &
-        "'001' AS punto_emision, a.autorizacion, a.fecha_inicio, a.fecha_caducidad, a.numero_inicial AS desde, a.numero_final AS hasta, a.autorizacion AS referencia, a.codigo_estado " &
-        "FROM sri_autorizacion a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento"
+        "'001' AS punto_emision, a.autorizacion, a.fecha_inicio, a.fecha_caducidad, a.numero_inicial AS desde, a.numero_final AS hasta, a.autorizacion AS referencia, a.codigo_estado, s.idsucursal, s.centro_costo " &
+        "FROM sri_autorizacion a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento " &
+        "LEFT JOIN m_sucursales s ON s.idsucursal = (SELECT MIN(x.idsucursal) FROM m_sucursales x WHERE x.idempresa = a.idempresa)"
 
     ''' <summary>The document's authorisations in force today.</summary>
     Public Shared Function Lista_CB(ByVal Codigo_Documento As Object) As DataTable
