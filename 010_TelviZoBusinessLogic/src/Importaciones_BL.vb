@@ -44,7 +44,9 @@ Public Class Importaciones_BL
         If BE Is Nothing Then Return New Importaciones_BE
         BE.Compras = Datos.Lista(Of Importaciones_BE.ComprasBE)("SELECT * FROM importaciones_compras WHERE idimportacion = @id", "@id", BE.Idimportacion)
         BE.Detalles = Datos.Lista(Of Importaciones_BE.DetalleBE)("SELECT * FROM importaciones_detalle WHERE idimportacion = @id ORDER BY idimportacion_detalle", "@id", BE.Idimportacion)
-        BE.Gastos = Datos.Lista(Of Importaciones_BE.AsignacionGastosBE)("SELECT * FROM importaciones_gastos WHERE idimportacion = @id ORDER BY idgasto", "@id", BE.Idimportacion)
+        ' The expense's prorating flag is stored S/N as the screen's radio group gives it; the entity holds it as 1/0.
+        BE.Gastos = Datos.Lista(Of Importaciones_BE.AsignacionGastosBE)("SELECT idgasto, idimportacion, idimportacion_concepto, codigo_moneda, idpersona, CASE WHEN flag_automatico = 'S' THEN 1 ELSE 0 END AS flag_automatico, " &
+            "importe_total_mn, importe_total_me, importe_total, tipo_cambio, fecha, glosa, idprovision, idauditoria, codigo_estado FROM importaciones_gastos WHERE idimportacion = @id ORDER BY idgasto", "@id", BE.Idimportacion)
         Return BE
     End Function
 

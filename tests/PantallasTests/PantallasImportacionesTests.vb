@@ -43,6 +43,14 @@ Public Class PantallasImportacionesTests
             Dim id = CInt(Ejecutar("SELECT idimportacion FROM importaciones WHERE glosa = @g", "@g", glosa))
             Assert.Equal(orden, CInt(Ejecutar("SELECT idorden FROM importaciones_compras WHERE idimportacion = @id", "@id", id)))
             Assert.Equal(100D, CDec(Ejecutar("SELECT valor_fob FROM importaciones_detalle WHERE idimportacion = @id AND codigo_producto = '1000100001'", "@id", id)))
+            ' Editar on the saved import (Importaciones.editar) shows it again with its order and an expense prorated automatically.
+            Ejecutar("INSERT INTO importaciones_gastos (idimportacion, idimportacion_concepto, codigo_moneda, flag_automatico, importe_total_mn, importe_total, tipo_cambio, codigo_estado) " &
+                     "VALUES (@id, 1, '01', 'S', 30, 30, 3.75, '01')", "@id", id)
+            Using pantalla As New ImportacionesEdit With {.Id = id}
+                pantalla.Show()
+                Assert.Equal(glosa, CStr(Ctl(pantalla, "txtGlosa").EditValue))
+                Assert.Equal(orden, CInt(DirectCast(Ctl(pantalla, "gcOrden").DataSource, DataTable).Rows(0)("idorden")))
+            End Using
         Finally
             RemoveHandler Application.Idle, elegir
             For Each t In {"importaciones_compras", "importaciones_detalle", "importaciones_gastos", "importaciones"}
