@@ -11,8 +11,8 @@ CREATE OR REPLACE VIEW mb_demo.busqueda_producto AS
     FROM mb_demo.productos a LEFT JOIN mb_demo.unidad_medida u ON u.codigo_unimed = a.codigo_unimed WHERE a.codigo_estado = '01';
 
 -- The point-of-sale product finder (PRODUCTOS_VENTAS, PRODUCTO_TODOS): the finder's product row with the public price
--- of the point-of-sale list, its discount ("Dscto", flag_dscto), offer ("En Oferta" SI/NO, "Oferta") and the purchase
+-- of the point-of-sale list, its discount ("Dscto"; flag_dscto: the product takes the promotions' discounts, all but donations and bags), offer ("En Oferta" SI/NO, "Oferta") and the purchase
 -- type item (characteristic TIPO COMPRA) that the quick sale copies onto a new line.
 CREATE OR REPLACE VIEW mb_demo.busqueda_producto_venta AS
-    SELECT b.*, CASE WHEN COALESCE(l.porc_descuento_publico, 0) > 0 THEN 'S' ELSE 'N' END AS flag_dscto, COALESCE(l.porc_descuento_publico, 0) AS dscto, CASE WHEN l.flag_precio_oferta = 'S' THEN 'SI' ELSE 'NO' END AS "En Oferta", COALESCE(l.precio_oferta, 0) AS oferta, COALESCE((SELECT CAST(MIN(pc.iditem) AS varchar(20)) FROM mb_demo.producto_caracteristica pc JOIN mb_demo.caracteristica c ON c.idcaracteristica = pc.idcaracteristica AND c.identificador = 'TIPO COMPRA' WHERE pc.codigo_producto = b.codigo_producto), '0') AS tipocompraiditem 
+    SELECT b.*, CASE WHEN b.flag_donacion = 'S' OR b.flag_icbper = 'S' THEN 'N' ELSE 'S' END AS flag_dscto, COALESCE(l.porc_descuento_publico, 0) AS dscto, CASE WHEN l.flag_precio_oferta = 'S' THEN 'SI' ELSE 'NO' END AS "En Oferta", COALESCE(l.precio_oferta, 0) AS oferta, COALESCE((SELECT CAST(MIN(pc.iditem) AS varchar(20)) FROM mb_demo.producto_caracteristica pc JOIN mb_demo.caracteristica c ON c.idcaracteristica = pc.idcaracteristica AND c.identificador = 'TIPO COMPRA' WHERE pc.codigo_producto = b.codigo_producto), '0') AS tipocompraiditem 
     FROM mb_demo.busqueda_producto b LEFT JOIN mb_demo.lista_precio_detalle l ON l.codigo_producto = b.codigo_producto AND l.idprecio = 1 AND l.idlista = (SELECT MIN(p.idlista) FROM mb_demo.lista_precio p WHERE p.flag_puntoventa = 'S');

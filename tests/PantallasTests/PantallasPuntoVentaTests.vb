@@ -59,6 +59,38 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>A Convenio taken in the quick sale (cbConvenios, a promotion of the engine with its agreement) gives the sale's product line the
+    ''' agreement's discount.</summary>
+    <Fact>
+    Public Sub Venta_rapida_con_convenio_descuenta_la_linea()
+        Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL
+        Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = "CONVENIO PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01",
+            .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1)}
+        Dim Parametros = BL.TraerParametros(0)
+        Dim p = Parametros.NewRow()
+        p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_CONVENIOS") = "S"
+        Parametros.Rows.Add(p)
+        Dim Sucursales = BL.TraerSucursales(0)
+        Sucursales.Rows.Add(0, 1, 1)
+        Dim Convenios = BL.TraerConvenios(0)
+        Convenios.Rows.Add(0, 1, "20100000002", "EMPRESA PRUEBA", 10D, 500D)
+        Assert.True(BL.Nuevo(BE, Parametros, BL.TraerParametrosCaracteristicas(0, 0), Sucursales, BL.TraerCategoriasLineas(0), BL.TraerDNI(0), Convenios, BL.TraerMarcas(0),
+                             BL.TraerProductos(0), BL.TraerProductosListaNegra(0), BL.TraerCombo(0), BL.TraerGrupo(0), BL.TraerCategoriasLineas2(0), BL.TraerProductos2(0), BL.TraerFormaPago(0)))
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+                Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                Ctl(pantalla, "cbConvenios").EditValue = BE.IDMOTOR
+                Dim linea = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & Venta.Producto & "'").Single()
+                Assert.Equal(10D, CDec(linea("porc_descuento")))
+                Assert.Equal(BE.IDMOTOR, CInt(linea("idmotor")))
+            End Using
+        Finally
+            BL.Anula(BE.IDMOTOR, 0)
+        End Try
+    End Sub
+
     ''' <summary>A new loan of assets (Comodato > Nuevo) and the asset form: header fields with their captions above the grid, the bar on its dock.</summary>
     <Fact>
     Public Sub Comodato_y_activo_muestran_la_cabecera_y_su_barra()
