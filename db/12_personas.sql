@@ -102,3 +102,6 @@ INSERT INTO mb_demo.m_area_trabajo_jefe (area_trabajo, codigo_usuario) VALUES ('
 INSERT INTO mb_demo.trabajador (idpersona, secuencia, fecha_ingreso, idarea, idcargo, idempresa, genero, sucursal, idsede) VALUES (3, 1, '2020-01-01', 2, 2, 1, 'M', 1, 1);
 INSERT INTO mb_demo.personas_horarios (idpersona, codigo_horario, dni) VALUES (3, 1, 12345678);
 INSERT INTO mb_demo.reloj (idreloj, reloj, idsucursal) VALUES (1, 'RELOJ PRINCIPAL', 1);
+
+-- The demo business customer's seller, whom the sales screens that take the customer's own seller (the Ecuador sale) fill in.
+INSERT INTO mb_demo.persona_vendedor (idpersona, idvendedor) VALUES (15, 1) ON CONFLICT DO NOTHING;
