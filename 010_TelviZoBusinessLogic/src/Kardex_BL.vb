@@ -504,9 +504,9 @@ Public Class Kardex_BL
         Return Datos.Tabla(Detalle & " AND k.idorden = @o AND k.tipo_movimiento = 'E' AND k.codigo_estado <> '05' ORDER BY k.fecha, d.secuencia", "@o", Id(IdOrden))
     End Function
 
-    ''' <summary>Exits charged to the work order (kardex.idot), valued at their cost.</summary>
+    ''' <summary>Exits charged to the work order (kardex.idot), valued at their cost (costo_movimiento, costo_movimientod: the line's total).</summary>
     Public Shared Function traerConsumosPorOT(ByVal IdOT As Object) As DataTable
-        Return Datos.Tabla("SELECT d.codigo_producto, p.producto, d.cantidad, d.costo_movimiento / NULLIF(d.cantidad, 0) AS costo_movimiento, d.costo_movimiento AS importe, k.fecha, k.idkardex FROM kardex k " &
+        Return Datos.Tabla("SELECT d.codigo_producto, p.producto, d.cantidad, d.costo_movimiento / NULLIF(d.cantidad, 0) AS costo_unitario, d.costo_movimiento, d.costo_movimientod, d.costo_movimiento AS importe, k.fecha, k.idkardex FROM kardex k " &
             "JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE k.idot = @ot AND k.tipo_movimiento = 'S' " &
             "AND k.codigo_estado <> '05' ORDER BY k.fecha", "@ot", Id(IdOT))
     End Function

@@ -48,10 +48,11 @@ Public Class Produccion_BL
                            "WHERE d.idot = @id ORDER BY d.codigo_producto", "@id", CInt(Val(If(IdOT, 0))))
     End Function
 
-    ''' <summary>Purchase orders of services charged to the order (idorden, documento, persona, fecha, importe_total ...); order 0 gives the empty table.</summary>
+    ''' <summary>Purchase orders of services charged to the order, with the columns of the orders' list the screen adds them from
+    ''' (idorden, tipo_documento, documento, fecha_emision, persona, moneda, codigo_moneda, importe_soles, importe_dolares, observacion); order 0 gives the empty table.</summary>
     Public Function traerServiciosPorOT(ByVal IdOT As Object) As DataTable
-        Return Datos.Tabla("SELECT s.idorden, s.idorden AS documento, MIN(s.fecha) AS fecha, MIN(s.codigo_moneda) AS moneda, SUM(s.cantidad * s.precio_unitario) AS importe_total, " &
-                           "MIN(s.codigo_estado) AS codigo_estado FROM orden_produccion_servicio s WHERE s.idot = @id GROUP BY s.idorden ORDER BY s.idorden", "@id", CInt(Val(If(IdOT, 0))))
+        Return Datos.Tabla(Compra_Orden_BL.Lista & " AND CAST(a.idorden AS varchar(20)) IN (SELECT s.idorden FROM orden_produccion_servicio s WHERE s.idot = @id) ORDER BY a.idorden",
+                           "@id", CInt(Val(If(IdOT, 0))))
     End Function
 
     ''' <summary>Warehouse documents (kardex) of consumption charged to the order.</summary>

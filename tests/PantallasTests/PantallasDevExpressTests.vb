@@ -181,6 +181,18 @@ Public Class PantallasDevExpressTests
     End Sub
 
     <Fact>
+    Public Sub EditarUnaOrdenDeProduccionMuestraSusUnidadesYServicios()
+        Dim BE As New Produccion_BE With {.FECHA_INICIO = Today, .FECHA_CIERRE = Today.AddDays(20), .CODIGO_ESTADO = "01",
+            .DETALLES = New System.Collections.Generic.List(Of Produccion_BE.DetalleBE) From {New Produccion_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .PRODUCCION = 120}}}
+        Assert.True(New TelviZo.BusinessLogic.Produccion_BL().nuevo(BE))
+        Using pantalla As New GastosFabricacion With {.Id = BE.IDOT}
+            pantalla.Show()
+            Assert.Equal(120D, CDec(DirectCast(Ctl(pantalla, "txtUnidadesProduccion"), DevExpress.XtraEditors.BaseEdit).EditValue))
+            Assert.True(DirectCast(DirectCast(Ctl(pantalla, "gcOrden"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Columns.Contains("importe_soles"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub StockALaFechaListaSinLineaElegida()
         Using pantalla As New StockFecha
             pantalla.Show()
