@@ -79,9 +79,9 @@ Public Class VentasBI_BL
             "CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END AS saldo, d.costo_movimiento, " &
             "(SELECT m.movimiento_almacen FROM almacen_movimiento m WHERE m.idmovimiento = k.idmovimiento) AS movimiento_almacen, " &
             "(SELECT c.documento FROM cabecera_documento c WHERE c.idtransaccion = k.idtransaccion AND k.idtransaccion <> 0) AS doc_vta, " &
-            "CASE WHEN k.tipo_movimiento = 'E' THEN k.numero_documento_factura END AS guia_ingreso, (SELECT 'OC-' || CAST(o.numero_orden AS varchar(20)) FROM compras_orden_cabecera o WHERE o.idorden = k.idorden) AS nro_oc, " &
+            "CASE WHEN k.tipo_movimiento = 'E' THEN k.numero_documento_factura END AS guia_ingreso, (SELECT 'OC-' || CAST(o.numero_orden AS varchar(20)) FROM compras_orden_cabecera o WHERE o.idorden = COALESCE(NULLIF(d.idorden, 0), k.idorden)) AS nro_oc, " &
             "(SELECT p.persona FROM persona p WHERE p.idpersona = k.idpersona AND k.tipo_persona = 2) AS proveedor, " &
-            "(SELECT MAX(s.usuario_creacion) FROM compras_orden_detalle od JOIN compras_solicitud_cabecera s ON s.idsolicitud = od.idsolicitud WHERE od.idorden = k.idorden) AS usuario_solicitante " &
+            "(SELECT MAX(s.usuario_creacion) FROM compras_orden_detalle od JOIN compras_solicitud_cabecera s ON s.idsolicitud = od.idsolicitud WHERE od.idorden = COALESCE(NULLIF(d.idorden, 0), k.idorden)) AS usuario_solicitante " &
             "FROM kardex k INNER JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
             "WHERE k.fecha >= @d AND k.fecha < @h) a LEFT JOIN (SELECT p.*, p.codigo_categoria AS idcategoria FROM producto p) b ON b.codigo_producto = a.codigo_producto " &
             "LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen ad ON ad.idalmacen = a.idalmacen_destino LEFT JOIN empresa e ON e.idempresa = a.idempresa WHERE 1 = 1" &
