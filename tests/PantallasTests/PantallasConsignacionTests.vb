@@ -26,7 +26,7 @@ Public Class PantallasConsignacionTests
         ' The line dialog refuses a product with no stock in the warehouse (almacen_saldo): the test brings its own, whatever other tests left.
         Ejecutar("INSERT INTO almacen_saldo (idalmacen, codigo_producto, saldo) VALUES (1, '1000100001', 0) ON CONFLICT DO NOTHING")
         Dim antes = CDec(Ejecutar("SELECT saldo FROM almacen_saldo WHERE idalmacen = 1 AND codigo_producto = '1000100001'"))
-        Ejecutar("UPDATE almacen_saldo SET saldo = 2 WHERE idalmacen = 1 AND codigo_producto = '1000100001'")
+        Ejecutar("UPDATE almacen_saldo SET saldo = 1000 WHERE idalmacen = 1 AND codigo_producto = '1000100001'")
         Try
             Using t As New Timer With {.Interval = 200}
                 AddHandler t.Tick, responder
