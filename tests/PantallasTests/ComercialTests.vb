@@ -143,7 +143,7 @@ Public Class ComercialTests
     <Fact>
     Public Sub AnalisisMayoristaFiltraPorLaZonaDelVendedor()
         Dim id = Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today,
-            .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 118,
+            .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 118,
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 2,
             .Precio_Unitario = 59, .Importe_Total = 118}})}, Nothing, Nothing, Nothing, Nothing, Nothing)
         Try
@@ -208,6 +208,17 @@ Public Class ComercialTests
             pantalla.Show()
             Dim primera = New Interfaces_BL().traerInterfacesPorId(Ctl(pantalla, "gvInterfaces").GetRowCellValue(0, "idinterfaces"))
             Assert.Equal(primera.Interfaces, Ctl(pantalla, "gvInterfaces").GetRowCellValue(0, "interface"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DocumentoDeVentaNuevoSinDocumentoMarcaYDesmarcaConsignacionYMuestraSusLineas()
+        Using pantalla As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "", .Flag_consignacion = "N"}
+            pantalla.Show()
+            Ctl(pantalla, "chkConsignacion").EditValue = "S"
+            Ctl(pantalla, "chkConsignacion").EditValue = "N"
+            Assert.Equal("S", Ctl(pantalla, "chAfectaInventario").EditValue)
+            Assert.NotNull(Ctl(pantalla, "gvDetalle").Columns("cantidad"))
         End Using
     End Sub
 

@@ -36,6 +36,61 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(resumen, doc.GetElementsByTagName("DigestValue", "http://www.w3.org/2000/09/xmldsig#")(0).InnerText)
     End Sub
 
+    ''' <summary>The quick sale's customer dialog (Man_Cliente_Edit at the height of 340 that VentaRapidaRetail.Cliente gives it): the
+    ''' e-mail that its Grabar asks for stays in sight above the bar.</summary>
+    <Fact>
+    Public Sub Cliente_de_venta_rapida_muestra_el_correo_que_pide()
+        Using pantalla As New Man_Cliente_Edit With {.ventaRapida = True, .Height = 340}
+            pantalla.Show()
+            Dim correo As Control = Ctl(pantalla, "txtEmail")
+            Assert.True(correo.Height > 0)
+            Assert.True(correo.Bottom <= CType(Ctl(pantalla, "barDockControlBottom"), Control).Top)
+        End Using
+    End Sub
+
+    ''' <summary>The quick sale's payment dialog (VentaRapidaRetailFormaPago as VentaRapidaRetail.Cobrar opens it) offers the gift card
+    ''' with the shipped settings.</summary>
+    <Fact>
+    Public Sub Cobro_de_venta_rapida_ofrece_la_gift_card()
+        Using pantalla As New VentaRapidaRetailFormaPago With {.Cambiar_FPV = True, .Flag_Venta_Rapida = True, .S_Total = 10,
+                .Tabla_FPV = TelviZo.BusinessLogic.DocumentoVenta_BL.Listar_Todos_Movimientos(0, Date.MinValue, Date.MinValue)}
+            pantalla.Show()
+            Assert.True(CType(Ctl(pantalla, "btnGiftCard"), Control).Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>A Convenio taken in the quick sale (cbConvenios, a promotion of the engine with its agreement) gives the sale's product line the
+    ''' agreement's discount.</summary>
+    <Fact>
+    Public Sub Venta_rapida_con_convenio_descuenta_la_linea()
+        Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL
+        Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = "CONVENIO PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01",
+            .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1)}
+        Dim Parametros = BL.TraerParametros(0)
+        Dim p = Parametros.NewRow()
+        p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_CONVENIOS") = "S"
+        Parametros.Rows.Add(p)
+        Dim Sucursales = BL.TraerSucursales(0)
+        Sucursales.Rows.Add(0, 1, 1)
+        Dim Convenios = BL.TraerConvenios(0)
+        Convenios.Rows.Add(0, 1, "20100000002", "EMPRESA PRUEBA", 10D, 500D)
+        Assert.True(BL.Nuevo(BE, Parametros, BL.TraerParametrosCaracteristicas(0, 0), Sucursales, BL.TraerCategoriasLineas(0), BL.TraerDNI(0), Convenios, BL.TraerMarcas(0),
+                             BL.TraerProductos(0), BL.TraerProductosListaNegra(0), BL.TraerCombo(0), BL.TraerGrupo(0), BL.TraerCategoriasLineas2(0), BL.TraerProductos2(0), BL.TraerFormaPago(0)))
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+                Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                Ctl(pantalla, "cbConvenios").EditValue = BE.IDMOTOR
+                Dim linea = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & Venta.Producto & "'").Single()
+                Assert.Equal(10D, CDec(linea("porc_descuento")))
+                Assert.Equal(BE.IDMOTOR, CInt(linea("idmotor")))
+            End Using
+        Finally
+            BL.Anula(BE.IDMOTOR, 0)
+        End Try
+    End Sub
+
     ''' <summary>A new loan of assets (Comodato > Nuevo) and the asset form: header fields with their captions above the grid, the bar on its dock.</summary>
     <Fact>
     Public Sub Comodato_y_activo_muestran_la_cabecera_y_su_barra()

@@ -40,10 +40,20 @@ Public Class ArchivoYVentasBITests
     End Sub
 
     <Fact>
+    Public Sub DataMart_de_movimientos_cuenta_los_ingresos_con_su_movimiento()
+        Dim p = "M" & (Now.Ticks Mod 100000000)
+        Dim id = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 1, .Codigo_Documento = "007", .Fecha = Now.AddMinutes(-1), .Codigo_Moneda = "01",
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = 7}})}, Nothing, Nothing, Nothing, Nothing)
+        Dim fila = VentasBI_BL.DMMovimiento(Today, Today, " AND a.codigo_producto = '" & p & "'").Rows(0)
+        Assert.Equal(7D, CDec(fila("ingresos")))
+        Assert.Equal("COMPRA NACIONAL", fila("movimiento_almacen"))
+    End Sub
+
+    <Fact>
     Public Sub DataMart_B2B_trae_fecha_venta_neta_y_costo()
         Dim dia = New Date(2001, 2, 3)
         Dim id = CInt(Valor("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, importe_total, " &
-                            "codigo_moneda, codigo_estado, idpersona) VALUES (1, 1, '03', 1, 7, 'B001-7', @f, 59, '01', '12', 15) RETURNING idtransaccion", "@f", dia))
+                            "codigo_moneda, tipo_cambio, codigo_estado, idpersona) VALUES (1, 1, '03', 1, 7, 'B001-7', @f, 59, '01', 3.75, '12', 15) RETURNING idtransaccion", "@f", dia))
         Try
             Valor("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, precio_unitario, importe_subtotal, importe_impuesto, importe_total, " &
                   "costo_unitario) VALUES (@id, 1, 'B2B-1', 'PRODUCTO B2B', 2, 29.5, 50, 9, 59, 20)", "@id", id)
