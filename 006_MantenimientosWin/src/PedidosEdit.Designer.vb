@@ -1289,6 +1289,7 @@ Partial Class PedidosEdit
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1454, 520)
+        Me.AutoScroll = True
         Me.Controls.Add(Me.rgComprador)
         Me.Controls.Add(Me.rgCliente)
         Me.Controls.Add(Me.cboAgencia3)
