@@ -24,15 +24,15 @@ Public Class VentasBI_BL
     ''' Filtro2 given SQL over the row (T1: departamento, provincia, distrito, zona, TXD ...; FECHA, venta_neta_actual and costo_venta_txd
     ''' are the day, the net sale and its cost under the names of the B2B pivot, costo_venta2_q that net cost as DMVentas names it; the
     ''' department store (TXD, departamental) is the customer, its store (sucursal_txd, *_LOCAL_TXD) the branch that sold, its corner the
-    ''' brand, and the *_txd, *_SB and *_ACTUAL names give the line's product, parent, season, cost, price and units).</summary>
+    ''' brand, and the *_txd, *_SB and *_ACTUAL names give the line's product, parent (DESC_PADRE_*: the parent product's description), season, cost, price and units).</summary>
     Friend Shared Function Ventas(Desde As Object, Hasta As Object, Filtro As Object, IdPersona As Integer, Filtro2 As Object) As DataTable
         Return Datos.Tabla("SELECT * FROM (SELECT v.*, CAST(NULL AS varchar(100)) AS departamento, CAST(NULL AS varchar(100)) AS provincia, CAST(NULL AS varchar(100)) AS zona, " &
                            "v.persona AS TXD, v.persona AS departamental, v.marca AS corner_marca_txd, v.codigo_marca AS idcorner, v.sucursal AS sucursal_txd, v.idsucursal AS idsucursal_txd, " &
                            "v.codigo_producto AS codigo_producto_txd, v.producto AS producto_txd, v.codigo_padre AS padre_txd, v.codigo_padre AS codigo_padre_txt, v.temporada AS temporada_txd, " &
                            "v.costo_unitario AS costo_unitario_txd, v.precio_unitario AS pvp_publico, v.codigo_padre AS CODIGO_PADRE_SB, v.codigo_producto AS CODIGO_HIJO_SB, " &
-                           "v.producto AS DESC_HIJO_SB, v.codigo_producto AS SKU_TXD, v.codigo_padre AS SKU_PADRE_TXD, v.producto AS DESC_HIJO_TXD, v.idsucursal AS CODIGO_LOCAL_TXD, " &
+                           "v.producto AS DESC_HIJO_SB, v.codigo_producto AS SKU_TXD, v.codigo_padre AS SKU_PADRE_TXD, v.producto AS DESC_HIJO_TXD, pp.producto AS DESC_PADRE_SB, pp.producto AS DESC_PADRE_TXD, v.idsucursal AS CODIGO_LOCAL_TXD, " &
                            "v.sucursal AS DESC_LOCAL_TXD, v.temporada AS TEMPORADA_SB, v.temporada AS TEMPORADA_TXD, v.cantidad AS VENTA_UND_ACTUAL, v.costo_venta AS VENTA_COSTO_ACTUAL, " &
-                           "v.importe_subtotal - v.costo_venta AS CONTRIBUICION_TOTAL, CAST(EXTRACT(DAY FROM v.fecha_documento) AS int) AS DIA, CAST(EXTRACT(WEEK FROM v.fecha_documento) AS int) AS SEMANA, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd, v.costo_venta AS costo_venta2_q FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
+                           "v.importe_subtotal - v.costo_venta AS CONTRIBUICION_TOTAL, CAST(EXTRACT(DAY FROM v.fecha_documento) AS int) AS DIA, CAST(EXTRACT(WEEK FROM v.fecha_documento) AS int) AS SEMANA, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd, v.costo_venta AS costo_venta2_q FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v LEFT JOIN producto pp ON pp.codigo_producto = v.codigo_padre) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
                            " ORDER BY T1.fecha_documento, T1.idtransaccion, T1.secuencia", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1), "@p", IdPersona)
     End Function
 
