@@ -129,11 +129,10 @@ Partial Public Class Tran_Liquidacion_Edit
     End Sub
 
     Public Sub No_Registrado(ByVal Editar As Boolean)
-        Dim frm As New Tran_Compensacion_No_Registrado
+        ' The settlement's own line dialog: a line may be a deposit (Con Deposito) into a bank account.
+        Dim frm As New Tran_Liquidacion_No_Registrado
         frm.Anio = CDate(deFechaEmision.EditValue).Year
-
-        ' The lines of a liquidation are expenses.
-        frm.Ingreso_Egreso = "E"
+        frm.Codigo_Moneda = cbMoneda.EditValue
 
         If Editar = True Then
             ' Edit mode needs a focused row. The CInt conversions fail on null cells.
@@ -149,9 +148,10 @@ Partial Public Class Tran_Liquidacion_Edit
             frm.BE.Codigo_Documento = Trim(GridView2.GetFocusedRowCellValue("codigo_documento"))
             frm.BE.Documento = CStr(GridView2.GetFocusedRowCellValue("documento"))
             frm.BE.Importe = Math.Abs(CDec(GridView2.GetFocusedRowCellValue("importe")))
-            frm.BE.Adelanto = CStr(GridView2.GetFocusedRowCellValue("adelanto"))
             frm.BE.DH = CStr(GridView2.GetFocusedRowCellValue("dh"))
-            frm.BE.IdAnexo = CInt(GridView2.GetFocusedRowCellValue("idanexo"))
+            frm.BE.Codigo_Banco = CStr(GridView2.GetFocusedRowCellValue("codigo_banco"))
+            frm.BE.Cuenta_Banco = CStr(GridView2.GetFocusedRowCellValue("cuenta_banco"))
+            frm.BE.Ingreso = CStr(GridView2.GetFocusedRowCellValue("ingreso"))
 
             frm.ShowDialog()
             ' Only Tag "1" means the dialog was confirmed. Anything else discards the entry.
@@ -181,7 +181,7 @@ Partial Public Class Tran_Liquidacion_Edit
                     row("importe") = frm.BE.Importe * If(frm.BE.DH = "H", -1, 1)
                     row("no_registrado") = "S"
                     row("tipo_cambio_original") = txtTipoCambio.EditValue
-                    row("adelanto") = frm.BE.Adelanto
+                    row("codigo_banco") = frm.BE.Codigo_Banco : row("cuenta_banco") = frm.BE.Cuenta_Banco : row("ingreso") = frm.BE.Ingreso
 
                     ' Code "01" is local currency and "02" is dollars. At rate 3.50, 100.00 in
                     ' "02" gives 350.00 local and 100.00 dollars, and 100.00 in "01" gives 100.00
@@ -207,8 +207,6 @@ Partial Public Class Tran_Liquidacion_Edit
                     row("tipo") = IIf(frm.BE.Cuenta <> "", "CUENTA", IIf(frm.BE.Partida <> "", "PARTIDA", "CONCEPTO"))
 
                     row("dtc") = 0.0
-                    row("idanexo") = frm.BE.IdAnexo
-                    row("anexo") = frm.BE.Anexo
                 Next
             End If
         Else
@@ -246,7 +244,7 @@ Partial Public Class Tran_Liquidacion_Edit
                 row("importe") = frm.BE.Importe * If(frm.BE.DH = "H", -1, 1)
                 row("no_registrado") = "S"
                 row("tipo_cambio_original") = txtTipoCambio.EditValue
-                row("adelanto") = frm.BE.Adelanto
+                row("ingreso") = frm.BE.Ingreso
 
 
                 If row("codigo_moneda") = "01" Then
@@ -266,14 +264,12 @@ Partial Public Class Tran_Liquidacion_Edit
                 row("tipo") = IIf(frm.BE.Cuenta <> "", "CUENTA", IIf(frm.BE.Partida <> "", "PARTIDA", "CONCEPTO"))
 
                 row("dtc") = 0.0
-                row("idanexo") = frm.BE.IdAnexo
-                row("anexo") = frm.BE.Anexo
 
                 row("idtransaccion") = 0
 
                 'PARA CHEQUES EN CARTERAS
-                row("codigo_banco") = ""
-                row("cuenta_banco") = ""
+                row("codigo_banco") = frm.BE.Codigo_Banco
+                row("cuenta_banco") = frm.BE.Cuenta_Banco
                 row("secuencia") = 0
                 row("cheque") = 0
                 row("cheque_item") = 0
@@ -302,30 +298,28 @@ Partial Public Class Tran_Liquidacion_Edit
     End Sub
 
     ''' <summary>
-    ''' What is left of the advances (a negative total) comes back into the bank account of the
-    ''' first advance as an income movement; with nothing left there is no movement.
+    ''' Each line entered as a deposit (Con Deposito) into a bank account is an income movement of
+    ''' that account, of the line's amount.
     ''' </summary>
     Public Sub Grabar_Ingreso()
         BE_CtaBcoMov = New List(Of Movimiento_Cuenta_Banco_BE)
-        Actualizar_Labels()
-        If Total >= 0 Then Exit Sub
-        Dim adelantos() As DataRow = TB.Select("no_registrado='N' AND ISNULL(codigo_banco,'')<>''")
-        If adelantos.Length = 0 Then Exit Sub
-        Dim mov As New Movimiento_Cuenta_Banco_BE
-        mov.Codigo_Banco = adelantos(0)("codigo_banco")
-        mov.Cuenta_Banco = adelantos(0)("cuenta_banco")
-        mov.Movimiento = 0
-        mov.Fecha = deFechaEmision.EditValue
-        mov.Codigo_Moneda = cbMoneda.EditValue
-        mov.Ingreso_Egreso = "I"
-        mov.Descripcion = txtGlosa.EditValue
-        mov.Tipo_Cambio = txtTipoCambio.EditValue
-        mov.Importe = Math.Abs(Total)
-        mov.Tipo_Persona = Val(cbTipoAuxiliar.EditValue)
-        mov.IdPersona = Val(busAuxiliar.Codigo)
-        mov.IdProyecto = IIf(busProyecto.Codigo = Nothing, 0, Val(busProyecto.Codigo))
-        mov.Automatico = "S"
-        BE_CtaBcoMov.Add(mov)
+        For Each deposito As DataRow In TB.Select("no_registrado='S' AND ingreso='S' AND ISNULL(codigo_banco,'')<>''")
+            Dim mov As New Movimiento_Cuenta_Banco_BE
+            mov.Codigo_Banco = deposito("codigo_banco")
+            mov.Cuenta_Banco = deposito("cuenta_banco")
+            mov.Movimiento = 0
+            mov.Fecha = deFechaEmision.EditValue
+            mov.Codigo_Moneda = cbMoneda.EditValue
+            mov.Ingreso_Egreso = "I"
+            mov.Descripcion = txtGlosa.EditValue
+            mov.Tipo_Cambio = txtTipoCambio.EditValue
+            mov.Importe = Math.Abs(deposito("importe"))
+            mov.Tipo_Persona = Val(cbTipoAuxiliar.EditValue)
+            mov.IdPersona = Val(busAuxiliar.Codigo)
+            mov.IdProyecto = IIf(busProyecto.Codigo = Nothing, 0, Val(busProyecto.Codigo))
+            mov.Automatico = "S"
+            BE_CtaBcoMov.Add(mov)
+        Next
     End Sub
 
 End Class

@@ -121,6 +121,11 @@ Partial Public Class Tran_Liquidacion_No_Registrado
         busAuxiliar.Codigo = ""
     End Sub
 
+    ' A deposit's bank account is chosen only for a line with a deposit.
+    Private Sub chIngreso_EditValueChanged(sender As Object, e As EventArgs) Handles chIngreso.EditValueChanged
+        cbBancoCuenta.Enabled = chIngreso.EditValue = "S"
+    End Sub
+
     Private Sub busGeneral_Actualizado(Valor As String) Handles busGeneral.Actualizado
         If busGeneral.Codigo <> "" AndAlso Trim(txtGlosa.Text) = "" Then txtGlosa.EditValue = busGeneral.Descripcion
     End Sub

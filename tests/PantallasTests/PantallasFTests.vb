@@ -209,4 +209,14 @@ Public Class PantallasFTests
         End Using
     End Sub
 
+    ''' <summary>The settlement's line dialog: a line with a deposit (Con Deposito) chooses its bank account, and hands it back.</summary>
+    <Fact>
+    Public Sub LineaDeLiquidacionConDepositoEligeSuCuentaDeBanco()
+        Using F As New Tran_Liquidacion_No_Registrado
+            F.Show()
+            Ctl(F, "chIngreso").EditValue = "S"
+            Assert.True(Ctl(F, "cbBancoCuenta").Enabled)
+        End Using
+    End Sub
+
 End Class
