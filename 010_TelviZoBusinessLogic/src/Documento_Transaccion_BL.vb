@@ -85,7 +85,7 @@ Public Class Documento_Transaccion_BL
                            "(SELECT lc.cuenta_vta FROM linea_contable_cuenta lc JOIN cabecera_documento h ON h.idtransaccion = a.idtransaccion WHERE lc.tipo_producto = p.tipo_producto " &
                            "AND lc.idplancontable = (SELECT MAX(pc.idplancontable) FROM plan_contable pc WHERE pc.anio = EXTRACT(YEAR FROM h.fecha_documento))) AS cuenta_vta, " &
                            "CAST(NULL AS varchar(20)) AS cuenta, a.codigo_producto AS codigo, COALESCE(a.producto, p.producto) AS descripcion, CAST('PRODUCTO' AS varchar(20)) AS tipo, " &
-                           "CAST(NULL AS varchar(20)) AS partida, 0 AS codigo_concepto, CAST('' AS varchar(20)) AS mensualidad, 0 AS anio_afiliado, 0 AS mes_afiliado, CAST('' AS varchar(20)) AS placa_afiliado " &
+                           "CAST(NULL AS varchar(20)) AS partida, 0 AS codigo_concepto, CAST('' AS varchar(20)) AS mensualidad, 0 AS anio_afiliado, 0 AS mes_afiliado, CAST('' AS varchar(20)) AS placa_afiliado, (SELECT h.idalmacen FROM cabecera_documento h WHERE h.idtransaccion = a.idtransaccion) AS idalmacen " &
                            "FROM detalle_documento a " &
                            "LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto LEFT JOIN cabecera_documento r ON r.idtransaccion = a.idtransaccion_percepcion WHERE a.idtransaccion = @id ORDER BY a.secuencia",
                            "@id", CInt(Val(If(IdTransaccion, 0))))
@@ -145,11 +145,11 @@ Public Class Documento_Transaccion_BL
                 "fecha_vencimiento, idpersona, tipo_persona, nombre, identidad, tipo_identidad_sunat, direccion, direccion_entrega, codigo_moneda, tipo_cambio, codigo_forpag, " &
                 "porcentaje_impuesto, importe_subtotal, importe_impuesto, importe_descuento, importe_inafecto, importe_total, porcentaje_descuento, codigo_estado, codigo_banco, cuenta_banco, " &
                 "idvendedor, documento_ref, idtransaccion_referencia, glosa, comentario, idvoucher, iddistribucion, idproyecto, numero_unico, flag_afecta_inventario, flag_consignacion, " &
-                "flag_pos, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
+                "flag_pos, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria, autorizacion, numero_establecimiento, numero_punto_emision) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
                 "@doc, @Fecha_Documento, @Fecha_Vencimiento, @IdPersona, @Tipo_Persona, @Nombre, @RucCliente, @Tipo_Identidad_Sunat, @Direccion, @Direccion_Entrega, @Codigo_Moneda, " &
                 "@Tipo_Cambio, @Codigo_ForPag, @Porc_Impuesto, @Importe_SubTotal, @Importe_IGV, @Importe_Descuento, @Importe_Inafecto, @Importe_Total, @Porc_Descuento, @Codigo_Estado, " &
                 "@Codigo_Banco, @Cuenta_Banco, @IdVendedor, @Documento_Referencia, @IdTransaccion_Origen, @Glosa, @Comentario, @IdVoucher, @IdDistribucion, @IdProyecto, @Numero_Unico, " &
-                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria)",
+                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria, @Autorizacion, @Numero_Establecimiento, @Numero_Punto_Emision)",
                 Datos.DeBE(BE, "@doc", Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
             Lineas(l, BE, BEMovimientos)
             ' The series moves on to the number used, as the POS sale's does.

@@ -59,6 +59,18 @@ Public Class MayoristaTests
         Assert.Single(BL.tranferenciaPedidosComercial(Today, Today, "a.idpedido = " & BE.IDPEDIDO).Rows)
     End Sub
 
+    ''' <summary>The Ecuador sale (Tran_Documento_Venta_Ecuador_Edit) reopens by its SRI authorisation and establishment.</summary>
+    <Fact>
+    Public Sub Venta_de_Ecuador_guarda_su_autorizacion()
+        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today,
+            .IdPersona = 3, .Codigo_Moneda = "01", .Codigo_ForPag = "003", .Porc_Impuesto = 12, .Importe_SubTotal = 100, .Importe_IGV = 12, .Importe_Total = 112,
+            .Autorizacion = "1122334455", .Numero_Establecimiento = 1, .Numero_Punto_Emision = 1, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({
+            New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 2, .Precio_Unitario = 50, .Importe_SubTotal = 100, .Importe_Impuesto = 12, .Importe_Total = 112}})}
+        Dim leido = Documento_Transaccion_BL.Obtener_Cabecera(Documento_Transaccion_BL.Nuevo(BE, Nothing, Nothing, Nothing, Nothing, Nothing))
+        Assert.Equal("1122334455", leido.Autorizacion)
+        Assert.Equal(1, leido.Numero_Establecimiento)
+    End Sub
+
     <Fact>
     Public Sub Pedido_se_registra_se_envia_a_aprobar_se_aprueba_y_se_anula()
         Dim BL As New Pedidos_BL, BE = Pedido()
