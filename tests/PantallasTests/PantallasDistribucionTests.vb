@@ -51,6 +51,21 @@ Public Class PantallasDistribucionTests
     End Sub
 
     <Fact>
+    Public Sub Ingreso_de_mercaderia_cuenta_una_unidad_por_lectura_aunque_se_pulse_la_caja_del_producto()
+        Using pantalla As New IngresoProductos
+            pantalla.Show()
+            Dim caja = DirectCast(Ctl(pantalla, "busGeneral"), Control)
+            Dim texto = caja.Controls.Find("popTexto", True)(0).Controls.OfType(Of TextBox)().First()
+            For i = 1 To 3
+                ' a click in the box, still showing the last product's name, places the caret; the scan that follows adds one unit
+                GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(texto, {EventArgs.Empty})
+                Ctl(pantalla, "busGeneral").Codigo = "1000100002"
+            Next
+            Assert.Equal(3D, CDec(DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows(0)("cantidad")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Salida_de_mercaderia_agrega_el_producto_y_baja_el_stock_de_su_almacen()
         ' The exit checks the stock that the warehouse's kardex gives (Varios_BL.ObenerStock): a goods entry of Partes brings it.
         Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 1, .Codigo_Documento = "PI", .Fecha = Now, .Codigo_Moneda = "01",

@@ -632,7 +632,7 @@ namespace DevExpress.XtraEditors
 
         public PopupContainerEdit()
         {
-            if (Box != null) { Box.ReadOnly = true; Box.Click += (s, e) => ShowPopup(); }
+            if (Box != null) { Box.ReadOnly = true; Box.Click += (s, e) => { if (Properties.TextEditStyle != TextEditStyles.Standard) ShowPopup(); }; } // a click in a text the user types into only places the caret
             if (Properties.Buttons.Count == 0) Properties.Buttons.Add(ownButton = new EditorButton(ButtonPredefines.Combo));
         }
 
