@@ -22,7 +22,8 @@ Public Class Requerimiento_Kardex_BL
     ''' <summary>Lines with product, pending quantity and the stock of the requirement's warehouse.</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal IdRequerimiento As Object) As DataTable
         Return Datos.Tabla("SELECT rd.idrequerimiento, rd.secuencia, rd.codigo_producto, p.producto, p.codigo_unimed AS unidad_medida, rd.cantidad, rd.cantidad_atendida, " &
-            "rd.cantidad - rd.cantidad_atendida AS cantidad_pendiente, rd.partida, rd.idmaquinaria, COALESCE((SELECT " & Kardex_BL.Stock & " " & Kardex_BL.Movs &
+            "rd.cantidad - rd.cantidad_atendida AS cantidad_pendiente, rd.partida, rd.idmaquinaria, " &
+            "COALESCE((SELECT MIN(c.codigo_compra) FROM producto_compra c WHERE c.codigo_producto = rd.codigo_producto), '') AS codigo_compra, COALESCE((SELECT " & Kardex_BL.Stock & " " & Kardex_BL.Movs &
             " AND d.codigo_producto = rd.codigo_producto AND k.idalmacen = r.idalmacen), 0) AS stock FROM requerimiento_kardex_detalle rd " &
             "JOIN requerimiento_kardex r ON r.idrequerimiento = rd.idrequerimiento LEFT JOIN producto p ON p.codigo_producto = rd.codigo_producto " &
             "WHERE rd.idrequerimiento = @id ORDER BY rd.secuencia", "@id", Kardex_BL.Id(IdRequerimiento))

@@ -643,7 +643,9 @@ namespace DevExpress.XtraEditors
 
         protected override void OnButtonClick(EditorButton button)
         {
-            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown) { if (IsPopupOpen) ClosePopup(); else ShowPopup(); }
+            // the arrow, or the first button shown (ActionButtonIndex 0: a finder's glyph button opens its list)
+            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown || button == Properties.Buttons.FirstOrDefault(b => b.Visible && ShowsButton(b)))
+            { if (IsPopupOpen) ClosePopup(); else ShowPopup(); }
         }
 
         protected virtual Control PopupContent => Properties.PopupControl;
