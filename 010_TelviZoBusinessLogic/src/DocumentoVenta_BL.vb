@@ -109,6 +109,8 @@ Public Class DocumentoVenta_BL
                 For Each d In BEGiftCard.Detalles
                     d.idtransaccion = id : d.Codigo_Movimiento_Caja = id
                     If String.IsNullOrEmpty(d.DocRefer) Then d.DocRefer = doc
+                    ' the quick sale builds the reference before the sale is numbered here (000-000000): it is the sale's series and number
+                    If d.DocRefer = "000-000000" Then d.DocRefer = Format(BE.Numero_Serie, "000") & "-" & Format(BE.Numero_Documento, "000000")
                     Gift_Card_Sede_Central_BL.Movimiento(l, d)
                 Next
             End If

@@ -43,8 +43,10 @@ Public Class ValesGiftCardTests
         Dim BE = Venta.Nueva(60, Today, "0001", Venta.Pago("011", "01", 60))
         BE.Movimientos(0).Gift_Card = tarjeta
         Dim consumo As New Gift_Card_Sede_Central_BE With {.Detalles = New List(Of Gift_Card_Sede_Central_BE.DetalleBE) From {
-            New Gift_Card_Sede_Central_BE.DetalleBE With {.Codigo_Gift = tarjeta, .Importe = 60, .Factor = -1, .Beneficiario = Gift_Pos_BL.Obtener(tarjeta).Nombre}}}
+            New Gift_Card_Sede_Central_BE.DetalleBE With {.Codigo_Gift = tarjeta, .Importe = 60, .Factor = -1, .Beneficiario = Gift_Pos_BL.Obtener(tarjeta).Nombre,
+            .DocRefer = Format(BE.Numero_Serie, "000") & "-" & Format(BE.Numero_Documento, "000000")}}} ' as the quick sale builds it, before the sale is numbered
         Assert.True(DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing, Nothing, Nothing, consumo) > 0)
+        Assert.Equal(Format(BE.Numero_Serie, "000") & "-" & Format(BE.Numero_Documento, "000000"), CStr(Gift_Card_Sede_Central_BL.ListaDetalle(tarjeta).Select("egresos > 0")(0)("documento")))
         Dim GC = Gift_Card_Sede_Central_BL.Obtener_Cabecera(tarjeta, ConfigurationManager.AppSettings("conexion_central"))
         Assert.Equal(40D, GC.Ingresos - GC.Egresos)
         Assert.ThrowsAny(Of Exception)(Function() DocumentoVenta_BL.NuevoComercial(Venta.Nueva(60, Today, "0001", Venta.Pago("011", "01", 60)), Nothing, Nothing, Nothing, Nothing, consumo))
