@@ -61,7 +61,7 @@ Public Class Comodato_BL
 
     Public Shared Function listaDetallesPorID(ByVal Idcomodato As Object) As DataTable
         Return Datos.Tabla("SELECT d.secuencia, d.codigo_producto, COALESCE(d.descripcion, p.producto) AS producto, COALESCE(d.codigo_unimed, p.codigo_unimed) AS codigo_unimed, d.cantidad, " &
-                           "d.cantidad_devuelta FROM comodato_detalle d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE d.idcomodato = @id ORDER BY d.secuencia",
+                           "d.cantidad_devuelta, 0.0 AS cajas, 0.0 AS botellas FROM comodato_detalle d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE d.idcomodato = @id ORDER BY d.secuencia",
                            "@id", CInt(Val(If(Idcomodato, 0))))
     End Function
 

@@ -259,10 +259,12 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(20D, CDec(Ejecutar("SELECT importe_cambio FROM cambio_dinero_caja WHERE glosa = @g", "@g", glosa)))
     End Sub
 
-    ''' <summary>A new loan of assets (Comodato > Nuevo) is saved with its document, customer and seller picked in the header's finders.</summary>
+    ''' <summary>A new loan of assets (Comodato > Nuevo) is saved with its document, customer and seller picked in the header's finders,
+    ''' and the two returnable containers (category 06) ticked in its product picker (Agregar).</summary>
     <Fact>
     Public Sub Comodato_nuevo_se_graba_con_su_cabecera()
         Dim antes = CInt(Ejecutar("SELECT COALESCE(MAX(idcomodato), 0) FROM comodato"))
+        Dim buscado = False
         Using pantalla As New ComodatoEdit
             pantalla.Show()
             Ctl(pantalla, "busDocumento").Codigo = "033"
@@ -271,15 +273,28 @@ Public Class PantallasPuntoVentaTests
             Assert.Equal("20601234565", CStr(Ctl(pantalla, "txtRuc").EditValue))
             Using t As New Timer With {.Interval = 200}
                 AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of ProductosInvetarios).Where(Function(x) x.Visible).ToList()
+                                           Dim tb = TryCast(Ctl(f, "gcProductos").DataSource, DataTable)
+                                           If tb Is Nothing OrElse tb.Select("codigo_producto IN ('6000100001', '6000100002')").Length < 2 Then
+                                               If Not buscado Then buscado = True : Ctl(f, "btnBuscar").PerformClick()
+                                               Continue For
+                                           End If
+                                           For Each r In tb.Select("codigo_producto IN ('6000100001', '6000100002')")
+                                               r("ok") = True : r("cantidad") = 3D
+                                           Next
+                                           Ctl(f, "btnGrabar").PerformClick()
+                                       Next
                                        For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
                                            f.Aceptar(True)
                                        Next
                                    End Sub
                 t.Start()
+                Ctl(pantalla, "btnAgregar").PerformClick()
                 Ctl(pantalla, "btnGuardar").PerformClick()
             End Using
         End Using
-        Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM comodato WHERE idcomodato > @a AND idpersona = 15 AND idvendedor = 1 AND codigo_documento = '033'", "@a", antes)))
+        Dim id = CInt(Ejecutar("SELECT MAX(idcomodato) FROM comodato WHERE idcomodato > @a AND idpersona = 15 AND idvendedor = 1 AND codigo_documento = '033'", "@a", antes))
+        Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM comodato_detalle WHERE idcomodato = @id AND cantidad = 3", "@id", id)))
     End Sub
 
 End Class
