@@ -82,6 +82,8 @@ Public Class TransferenciasTiendas
 
             If frm.Tag = "1" Then
                 TBTemp = frm.TB.Copy
+                ' The dispatched transfer (now '09') gets its stock exit from the dispatched lines.
+                recepcionar()
             End If
 
             ' Rebinding both grids and clearing TBDet means the next nuevo needs a transfer to be
