@@ -112,7 +112,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (5179, 'codigo_forpag', 'forma_pago', 'Formas de pago', 'SELECT a.codigo_forpag, a.forma_pago, a.nro_dias FROM forma_pago a WHERE a.codigo_estado = ''01'''),
     (5181, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
     (5182, 'idpersona', 'persona', 'Vendedores', 'SELECT * FROM busqueda_persona a WHERE a.tipo_persona = 3'),
-    (5183, 'codigo_documento', 'documento', 'Documentos', 'SELECT a.codigo_documento, a.documento, a.abreviado, a.codigo_tributario AS codigo_sunat, a.flag_venta, a.flag_notacredito, a.flag_notadebito, a.flag_requerimiento, a.flag_almacen, a.flag_compra, a.flag_serie FROM documento a WHERE a.codigo_estado = ''01'''),
+    (5183, 'codigo_documento', 'documento', 'Documentos', 'SELECT a.codigo_documento, a.documento, a.abreviado, a.codigo_tributario AS codigo_sunat, a.flag_venta, a.flag_notacredito, a.flag_notadebito, a.flag_requerimiento, a.flag_almacen, a.flag_compra, a.flag_serie, a.flag_fact_electronica FROM documento a WHERE a.codigo_estado = ''01'''),
     (5184, 'codigo_producto', 'producto', 'Productos', 'SELECT * FROM busqueda_producto a'),
     (5185, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
     (5186, 'idmotivo', 'motivo', 'Motivos de vale', 'SELECT a.idmotivo, a.motivo FROM vales_motivo a WHERE a.codigo_estado = ''01'''),

@@ -233,7 +233,7 @@ Partial Public Class Tran_Documento_Venta
             Else
                 ' An empty search code means all document types. Single quotes are doubled so that
                 ' a code containing a quote cannot break out of the literal.
-                filtro += IIf(busDocumento.Codigo = String.Empty, "", " and a.codigo_documento='" & busDocumento.Codigo.Replace("'", "''") & "'")
+                filtro += If(busDocumento.Codigo = String.Empty, "", " and a.codigo_documento='" & busDocumento.Codigo.Replace("'", "''") & "'")
             End If
             ' The sales-register mode sets the branch to 0, and a branch of 0 adds no branch
             ' condition, so every branch is listed.

@@ -592,10 +592,13 @@ Partial Class Tran_Documento_Venta_Edit
             ch.EditValue = "N"
         Next
         Me.chIncluyeIGV.EditValue = "N"
+        Me.txtObs.EditValue = ""
         Me.busDocumento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Documento_Venta
         Me.busCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Cliente
         Me.cboVendedor.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Vendedor
         Me.busDocRef.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.DocumentoRef
+        Me.cboCanal.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Canales
+        Me.cboOrdenDistribucion.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.orden_distribucion
         Me.Controls.Add(Me.chIncluyeIGV)
         Me.Controls.Add(Me.cbSerie)
         Me.Controls.Add(Me.LabelControl6)

@@ -84,8 +84,9 @@ Public Class Documento_Transaccion_BL
                            "a.flag_inafecto, a.costo_unitario, a.idtransaccion_percepcion, r.documento, r.fecha_documento, a.porc_percepcion, a.importe_percepcion, " &
                            "(SELECT lc.cuenta_vta FROM linea_contable_cuenta lc JOIN cabecera_documento h ON h.idtransaccion = a.idtransaccion WHERE lc.tipo_producto = p.tipo_producto " &
                            "AND lc.idplancontable = (SELECT MAX(pc.idplancontable) FROM plan_contable pc WHERE pc.anio = EXTRACT(YEAR FROM h.fecha_documento))) AS cuenta_vta, " &
-                           "CAST(NULL AS varchar(20)) AS cuenta FROM detalle_documento a " &
-                           "LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto LEFT JOIN cabecera_documento r ON r.idtransaccion = a.idtransaccion_percepcion WHERE a.idtransaccion = @id ORDER BY a.secuencia",
+                           "CAST(NULL AS varchar(20)) AS cuenta, CAST(NULL AS varchar(20)) AS partida, 0 AS codigo_concepto, um.unidad_medida, CAST(NULL AS varchar(200)) AS glosa, p.codigo_padre, " &
+                           "CAST(NULL AS varchar(200)) AS producto2, a.codigo_unimed_sunat, 'N' AS flag_titulo, 'N' AS flag_promocion, 0 AS precio_titulo, CAST(NULL AS varchar(20)) AS numero_guia, 0 AS idkardex FROM detalle_documento a " &
+                           "LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto LEFT JOIN unidad_medida um ON um.codigo_unimed = p.codigo_unimed LEFT JOIN cabecera_documento r ON r.idtransaccion = a.idtransaccion_percepcion WHERE a.idtransaccion = @id ORDER BY a.secuencia",
                            "@id", CInt(Val(If(IdTransaccion, 0))))
     End Function
 
