@@ -14,11 +14,11 @@ Public Class Help_Desk_BL
     End Function
 
     ''' <summary>Queue rows per store, queue and state (IPTIENDA, SUCURSAL, queue, estado, cantidad); Filtro is given SQL
-    ''' over fecha (the day), MARCA and IPTIENDA.</summary>
+    ''' over fecha (the day), MARCA (the brand's id, as the brand list hands it) and IPTIENDA.</summary>
     Public Shared Function Listar_Colas(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT IPTIENDA, SUCURSAL, queue, estado, COUNT(*) AS cantidad FROM (SELECT t.iptienda AS IPTIENDA, s.sucursal AS SUCURSAL, m.marca AS MARCA, " &
+        Return Datos.Tabla("SELECT IPTIENDA, SUCURSAL, queue, estado, COUNT(*) AS cantidad FROM (SELECT t.iptienda AS IPTIENDA, s.sucursal AS SUCURSAL, t.codigo_marca AS MARCA, " &
                            "q.queue, q.estado, CAST(q.fecha AS date) AS fecha FROM torberio_queue.dbo.QUEUE_MQ q JOIN hd_tienda t ON CAST(t.idsucursal AS varchar(40)) = q.IDMESSAGE " &
-                           "LEFT JOIN m_sucursales s ON s.idsucursal = t.idsucursal LEFT JOIN marca m ON m.codigo_marca = t.codigo_marca WHERE q.estado <> '42') x WHERE 1 = 1" &
+                           "LEFT JOIN m_sucursales s ON s.idsucursal = t.idsucursal WHERE q.estado <> '42') x WHERE 1 = 1" &
                            Datos.Filtro(Filtro) & " GROUP BY IPTIENDA, SUCURSAL, queue, estado ORDER BY SUCURSAL, queue")
     End Function
 
@@ -43,12 +43,15 @@ Public Class Help_Desk_BL
         TraerVersionesTiendas()
     End Sub
 
-    ''' <summary>One row per store: terminal, brand, version, last sale and queue rows pending.</summary>
+    ''' <summary>One row per store: terminal, brand, version, last sale, queue rows pending, and today's export packages that went
+    ''' out to the stores (_DIARIO_01 .. _MOTORES_05: ENVIADO when Export Info Tiendas logged its file ..._DIARIO_01.zip).</summary>
     Public Shared Function VerRptTiendas() As DataTable
-        Return Datos.Tabla("SELECT t.iptienda AS IPTIENDA, t.tienda AS TIENDA, m.marca AS MARCA, v.version AS VERSION, v.fecha AS FECHA_VERSION, " &
+        Dim envios = String.Concat({"DIARIO_01", "DIARIO_02", "DIARIO_03", "MOTORES_01", "MOTORES_02", "MOTORES_03", "MOTORES_04", "MOTORES_05"}.Select(
+            Function(n) "(SELECT CASE WHEN COUNT(*) > 0 THEN 'ENVIADO' END FROM torberio_faro.dbo.EXPORT_DATA_FECHAS_ARCHIVOS f WHERE f.FECHA = @hoy AND f.ARCHIVO LIKE '%_" & n & ".zip') AS _" & n & ", "))
+        Return Datos.Tabla("SELECT t.iptienda AS IPTIENDA, t.tienda AS TIENDA, m.marca AS MARCA, v.version AS VERSION, v.fecha AS FECHA_VERSION, " & envios &
                            "(SELECT MAX(c.fecha_documento) FROM cabecera_documento c WHERE c.idsucursal = t.idsucursal) AS ULTIMA_VENTA, " &
                            "(SELECT COUNT(*) FROM torberio_queue.dbo.QUEUE_MQ q WHERE q.IDMESSAGE = CAST(t.idsucursal AS varchar(40)) AND q.estado = '09') AS COLAS_PENDIENTES " &
-                           "FROM hd_tienda t LEFT JOIN hd_version_tienda v ON v.iptienda = t.iptienda LEFT JOIN marca m ON m.codigo_marca = t.codigo_marca ORDER BY t.tienda")
+                           "FROM hd_tienda t LEFT JOIN hd_version_tienda v ON v.iptienda = t.iptienda LEFT JOIN marca m ON m.codigo_marca = t.codigo_marca ORDER BY t.tienda", "@hoy", Today.ToString("yyyyMMdd"))
     End Function
 
     ''' <summary>Queues the store information (its store row) to every terminal.</summary>

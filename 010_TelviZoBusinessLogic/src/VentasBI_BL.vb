@@ -24,15 +24,15 @@ Public Class VentasBI_BL
     ''' Filtro2 given SQL over the row (T1: departamento, provincia, distrito, zona, TXD ...; FECHA, venta_neta_actual and costo_venta_txd
     ''' are the day, the net sale and its cost under the names of the B2B pivot, costo_venta2_q that net cost as DMVentas names it; the
     ''' department store (TXD, departamental) is the customer, its store (sucursal_txd, *_LOCAL_TXD) the branch that sold, its corner the
-    ''' brand, and the *_txd, *_SB and *_ACTUAL names give the line's product, parent, season, cost, price and units).</summary>
+    ''' brand, and the *_txd, *_SB and *_ACTUAL names give the line's product, parent (DESC_PADRE_*: the parent product's description), season, cost, price and units).</summary>
     Friend Shared Function Ventas(Desde As Object, Hasta As Object, Filtro As Object, IdPersona As Integer, Filtro2 As Object) As DataTable
         Return Datos.Tabla("SELECT * FROM (SELECT v.*, CAST(NULL AS varchar(100)) AS departamento, CAST(NULL AS varchar(100)) AS provincia, CAST(NULL AS varchar(100)) AS zona, " &
                            "v.persona AS TXD, v.persona AS departamental, v.marca AS corner_marca_txd, v.codigo_marca AS idcorner, v.sucursal AS sucursal_txd, v.idsucursal AS idsucursal_txd, " &
                            "v.codigo_producto AS codigo_producto_txd, v.producto AS producto_txd, v.codigo_padre AS padre_txd, v.codigo_padre AS codigo_padre_txt, v.temporada AS temporada_txd, " &
                            "v.costo_unitario AS costo_unitario_txd, v.precio_unitario AS pvp_publico, v.codigo_padre AS CODIGO_PADRE_SB, v.codigo_producto AS CODIGO_HIJO_SB, " &
-                           "v.producto AS DESC_HIJO_SB, v.codigo_producto AS SKU_TXD, v.codigo_padre AS SKU_PADRE_TXD, v.producto AS DESC_HIJO_TXD, v.idsucursal AS CODIGO_LOCAL_TXD, " &
+                           "v.producto AS DESC_HIJO_SB, v.codigo_producto AS SKU_TXD, v.codigo_padre AS SKU_PADRE_TXD, v.producto AS DESC_HIJO_TXD, pp.producto AS DESC_PADRE_SB, pp.producto AS DESC_PADRE_TXD, v.idsucursal AS CODIGO_LOCAL_TXD, " &
                            "v.sucursal AS DESC_LOCAL_TXD, v.temporada AS TEMPORADA_SB, v.temporada AS TEMPORADA_TXD, v.cantidad AS VENTA_UND_ACTUAL, v.costo_venta AS VENTA_COSTO_ACTUAL, " &
-                           "v.importe_subtotal - v.costo_venta AS CONTRIBUICION_TOTAL, CAST(EXTRACT(DAY FROM v.fecha_documento) AS int) AS DIA, CAST(EXTRACT(WEEK FROM v.fecha_documento) AS int) AS SEMANA, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd, v.costo_venta AS costo_venta2_q FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
+                           "v.importe_subtotal - v.costo_venta AS CONTRIBUICION_TOTAL, CAST(EXTRACT(DAY FROM v.fecha_documento) AS int) AS DIA, CAST(EXTRACT(WEEK FROM v.fecha_documento) AS int) AS SEMANA, v.fecha_documento2 AS FECHA, v.importe_subtotal AS venta_neta_actual, v.costo_venta AS costo_venta_txd, v.costo_venta AS costo_venta2_q FROM (" & Lineas & Datos.Filtro(Filtro) & " AND (@p = 0 OR a.idpersona = @p)) v LEFT JOIN producto pp ON pp.codigo_producto = v.codigo_padre) T1 WHERE 1 = 1" & Datos.Filtro(Filtro2) &
                            " ORDER BY T1.fecha_documento, T1.idtransaccion, T1.secuencia", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1), "@p", IdPersona)
     End Function
 
@@ -75,8 +75,14 @@ Public Class VentasBI_BL
         Return Datos.Tabla("SELECT a.*, b.producto, b.producto2, b.codigo_barras, b.codigo_padre, b.categoria, b.linea, b.sublinea, b.marca, b.temporada, b.coleccion, b.origen, " &
             "al.almacen, ad.almacen AS almacen_destino, e.empresa FROM (SELECT k.idkardex, k.idempresa, k.idalmacen, k.idalmacen_destino, k.idmovimiento, k.tipo_movimiento, k.fecha, k.glosa, " &
             "CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS doc_alm, k.idtransaccion, d.codigo_producto, " &
-            "CASE WHEN k.tipo_movimiento = 'I' THEN d.cantidad ELSE 0 END AS ingresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS salidas, " &
-            "CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END AS saldo, d.costo_movimiento FROM kardex k INNER JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
+            "CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS ingresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS salidas, " &
+            "CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END AS saldo, d.costo_movimiento, " &
+            "(SELECT m.movimiento_almacen FROM almacen_movimiento m WHERE m.idmovimiento = k.idmovimiento) AS movimiento_almacen, " &
+            "(SELECT c.documento FROM cabecera_documento c WHERE c.idtransaccion = k.idtransaccion AND k.idtransaccion <> 0) AS doc_vta, " &
+            "CASE WHEN k.tipo_movimiento = 'E' THEN k.numero_documento_factura END AS guia_ingreso, (SELECT 'OC-' || CAST(o.numero_orden AS varchar(20)) FROM compras_orden_cabecera o WHERE o.idorden = COALESCE(NULLIF(d.idorden, 0), k.idorden)) AS nro_oc, " &
+            "(SELECT p.persona FROM persona p WHERE p.idpersona = k.idpersona AND k.tipo_persona = 2) AS proveedor, " &
+            "(SELECT MAX(s.usuario_creacion) FROM compras_orden_detalle od JOIN compras_solicitud_cabecera s ON s.idsolicitud = od.idsolicitud WHERE od.idorden = COALESCE(NULLIF(d.idorden, 0), k.idorden)) AS usuario_solicitante " &
+            "FROM kardex k INNER JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
             "WHERE k.fecha >= @d AND k.fecha < @h) a LEFT JOIN (SELECT p.*, p.codigo_categoria AS idcategoria FROM producto p) b ON b.codigo_producto = a.codigo_producto " &
             "LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen ad ON ad.idalmacen = a.idalmacen_destino LEFT JOIN empresa e ON e.idempresa = a.idempresa WHERE 1 = 1" &
             Datos.Filtro(Filtro) & " ORDER BY a.fecha, a.idkardex", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1))

@@ -9,7 +9,7 @@ Public Class MayoristaTests
     ''' <summary>A one-line credit invoice to customer 3 (as the invoicing screens fill it), on the distribution order given.</summary>
     Private Shared Function Factura(Optional ByVal IdDistribucion As Integer = 0, Optional ByVal IdPedido As Integer = 0) As Integer
         Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
-            .IdPersona = 3, .Codigo_Moneda = "01", .Codigo_ForPag = "003", .Porc_Impuesto = 18, .Importe_SubTotal = 100, .Importe_IGV = 18, .Importe_Total = 118,
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .Porc_Impuesto = 18, .Importe_SubTotal = 100, .Importe_IGV = 18, .Importe_Total = 118,
             .IdDistribucion = IdDistribucion, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {
             .Codigo_Producto = "1000100001", .Cantidad = 2, .Precio_Unitario = 59, .Importe_SubTotal = 100, .Importe_Impuesto = 18, .Importe_Total = 118, .idpedido = IdPedido}})}
         Dim id = Documento_Transaccion_BL.Nuevo(BE, Nothing, Nothing, Nothing, Nothing, Nothing)
@@ -33,7 +33,7 @@ Public Class MayoristaTests
     <Fact>
     Public Sub Factura_con_el_numero_que_ofrece_su_serie_la_mueve_al_siguiente()
         Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today, .IdPersona = 3,
-            .Codigo_Moneda = "01", .Codigo_ForPag = "001", .Porc_Impuesto = 18, .Importe_Total = 118}
+            .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "001", .Porc_Impuesto = 18, .Importe_Total = 118}
         BE.Numero_Documento = Documento_Serie_BL.traerSerie("001", 1, 0).NumeroActual + 1
         Assert.True(Documento_Transaccion_BL.Nuevo(BE) > 0)
         Assert.Equal(BE.Numero_Documento, Documento_Serie_BL.traerSerie("001", 1, 0).NumeroActual)
@@ -41,7 +41,7 @@ Public Class MayoristaTests
 
     <Fact>
     Public Sub Comprobante_de_percepcion_se_guarda_con_su_importe_y_se_lista()
-        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "040", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 3, .Codigo_Moneda = "01",
+        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "040", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
             .flag_percepcion = "S", .importe_percepcion = 2.36D}
         Dim id = Documento_Transaccion_BL.Nuevo(BE)
         Dim fila = Documento_Transaccion_BL.Listar_Todos_Cabecera(Today, Today, "c.flag_percepcion='S'").Select("idtransaccion = " & id).Single()
@@ -57,6 +57,18 @@ Public Class MayoristaTests
         Assert.True(BL.nuevo(BE))
         Assert.Equal(3, BL.traerPedidoPorId(BE.IDPEDIDO).IDINTERFACE_PEDIDO)
         Assert.Single(BL.tranferenciaPedidosComercial(Today, Today, "a.idpedido = " & BE.IDPEDIDO).Rows)
+    End Sub
+
+    ''' <summary>The Ecuador sale (Tran_Documento_Venta_Ecuador_Edit) reopens by its SRI authorisation and establishment.</summary>
+    <Fact>
+    Public Sub Venta_de_Ecuador_guarda_su_autorizacion()
+        Dim BE As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today,
+            .IdPersona = 3, .Codigo_Moneda = "01", .Codigo_ForPag = "003", .Porc_Impuesto = 12, .Importe_SubTotal = 100, .Importe_IGV = 12, .Importe_Total = 112,
+            .Autorizacion = "1122334455", .Numero_Establecimiento = 1, .Numero_Punto_Emision = 1, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({
+            New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 2, .Precio_Unitario = 50, .Importe_SubTotal = 100, .Importe_Impuesto = 12, .Importe_Total = 112}})}
+        Dim leido = Documento_Transaccion_BL.Obtener_Cabecera(Documento_Transaccion_BL.Nuevo(BE, Nothing, Nothing, Nothing, Nothing, Nothing))
+        Assert.Equal("1122334455", leido.Autorizacion)
+        Assert.Equal(1, leido.Numero_Establecimiento)
     End Sub
 
     <Fact>
@@ -117,10 +129,18 @@ Public Class MayoristaTests
         Assert.False(OrdenDistribucion_BL.anular(od, 0))
     End Sub
 
+    <Fact>
+    Public Sub Tablero_de_despacho_cuenta_las_unidades_recibidas()
+        Dim antes = New DespachoDistribucion_BL().Llenar1(Today, Today)
+        Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 2, .IdMovimiento = 1, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .IdPersona = 3,
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 3}})}, Nothing, Nothing, Nothing, Nothing)
+        Assert.Equal(antes + 3D, New DespachoDistribucion_BL().Llenar1(Today, Today))
+    End Sub
+
     ''' <summary>A letter of exchange of 118 to the business customer 15 (it has no payment form); its id.</summary>
     Private Shared Function Letra() As Integer
         Return Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "035", .Numero_Serie = 1, .Fecha_Documento = Today,
-            .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 15, .Codigo_Moneda = "01", .Importe_Total = 118})
+            .Fecha_Vencimiento = Today.AddDays(30), .IdPersona = 15, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 118})
     End Function
 
     <Fact>

@@ -26,7 +26,7 @@ Public Class PantallasFTests
     ''' <summary>A sale (header and one line of the product) on the day; returns its id.</summary>
     Private Shared Function Venta(dia As Date, codigo As String, cantidad As Decimal, total As Decimal) As Integer
         Dim id = CInt(Ejecutar("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, " &
-                               "nombre, importe_total, codigo_estado) VALUES (1, 1, '03', 1, 77, 'B001-77', @f, 'CLIENTE PRUEBA', @t, '12') RETURNING idtransaccion", "@f", dia, "@t", total))
+                               "nombre, importe_total, tipo_cambio, codigo_estado) VALUES (1, 1, '03', 1, 77, 'B001-77', @f, 'CLIENTE PRUEBA', @t, 3.75, '12') RETURNING idtransaccion", "@f", dia, "@t", total))
         Ejecutar("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, precio_unitario, importe_subtotal, importe_total) " &
                  "VALUES (@id, 1, @c, 'PRODUCTO PRUEBA', @q, 1, @t, @t)", "@id", id, "@c", codigo, "@q", cantidad, "@t", total)
         Return id
@@ -150,7 +150,7 @@ Public Class PantallasFTests
             End Using
             Using letras As New Tran_Documento_Letra_X_Cobrar
                 letras.Show()
-                Assert.Single(Tabla(letras, "GridControl1").Select("idcredito = " & idr))
+                Assert.Single(Tabla(letras, "GridControl2").Select("idcredito = " & idr))
             End Using
         Finally
             Ejecutar("DELETE FROM compensacion WHERE idcompensacion = @id", "@id", idc)
@@ -196,6 +196,27 @@ Public Class PantallasFTests
         Finally
             Ejecutar("DELETE FROM documentos_recepcion_cabecera WHERE codigo_recepcion = @id", "@id", id)
         End Try
+    End Sub
+
+    ''' <summary>Cuentas de familias (322), Editar on a category: its saved accounts show, though each is in the plan once a year.</summary>
+    <Fact>
+    Public Sub CuentasDeUnaCategoriaSeVenAlEditar()
+        Using F As New FamiliaCategoriaCuentasEdit
+            F.Id_Registro = "1"
+            F.Show()
+            Assert.Equal(Ejecutar("SELECT p.descripcion FROM familia_categoria f JOIN plan_contable p ON p.cuenta = f.cuenta_venta AND p.idplancontable = f.idplancontable WHERE f.idcategoria = 1"),
+                         Ctl(F, "cboCuentaVenta").popTexto.EditValue)
+        End Using
+    End Sub
+
+    ''' <summary>The settlement's line dialog: a line with a deposit (Con Deposito) chooses its bank account, and hands it back.</summary>
+    <Fact>
+    Public Sub LineaDeLiquidacionConDepositoEligeSuCuentaDeBanco()
+        Using F As New Tran_Liquidacion_No_Registrado
+            F.Show()
+            Ctl(F, "chIngreso").EditValue = "S"
+            Assert.True(Ctl(F, "cbBancoCuenta").Enabled)
+        End Using
     End Sub
 
 End Class

@@ -632,7 +632,7 @@ namespace DevExpress.XtraEditors
 
         public PopupContainerEdit()
         {
-            if (Box != null) { Box.ReadOnly = true; Box.Click += (s, e) => ShowPopup(); }
+            if (Box != null) { Box.ReadOnly = true; Box.Click += (s, e) => { if (Properties.TextEditStyle != TextEditStyles.Standard) ShowPopup(); }; } // a click in a text the user types into only places the caret
             if (Properties.Buttons.Count == 0) Properties.Buttons.Add(ownButton = new EditorButton(ButtonPredefines.Combo));
         }
 
@@ -643,7 +643,9 @@ namespace DevExpress.XtraEditors
 
         protected override void OnButtonClick(EditorButton button)
         {
-            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown) { if (IsPopupOpen) ClosePopup(); else ShowPopup(); }
+            // the arrow, or the first button shown (ActionButtonIndex 0: a finder's glyph button opens its list)
+            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown || button == Properties.Buttons.FirstOrDefault(b => b.Visible && ShowsButton(b)))
+            { if (IsPopupOpen) ClosePopup(); else ShowPopup(); }
         }
 
         protected virtual Control PopupContent => Properties.PopupControl;
