@@ -535,6 +535,10 @@ Public Class Kardex_BL
     Public Shared Function GenerarTransferencia(ByVal E_C As ReposicionesCabecera_BE, ByVal Lista_Detalle As List(Of ReposicionesDetalle_BE)) As Boolean
         Dim mov = Datos.Tabla("SELECT idmovimiento, idmovimiento_inverso FROM almacen_movimiento WHERE flag_transferencia = 'S' AND entrada_salida = 'S' AND codigo_estado = '01' ORDER BY idmovimiento")
         If mov.Rows.Count = 0 Then Return False
+        ' The transfer is recorded first (its idkardex_origen takes the guide off the list), then its documents.
+        E_C.IdReposicion = Reposiciones_BL.Nuevo_Cabecera(E_C)
+        For Each d In Lista_Detalle : d.IdReposicion = E_C.IdReposicion : Next
+        Reposiciones_BL.Nuevo_Detalle(Lista_Detalle)
         Dim s As New Kardex_BE With {.IdAlmacen = E_C.IdAlmacen_Origen, .Idalmacen_destino = E_C.IdAlmacen_Destino, .Codigo_Documento = "005", .Fecha = Now,
             .IdMovimiento = Id(mov.Rows(0)("idmovimiento")), .Tipo_movimiento = "S", .idreposicion = E_C.IdReposicion, .idempresa = E_C.IdEmpresa, .Glosa = E_C.Glosa,
             .Detalles = New List(Of Kardex_BE.DetalleBE)}
