@@ -38,7 +38,8 @@ CREATE TABLE IF NOT EXISTS mb_demo.documento (
     flag_os varchar(1) DEFAULT 'N', flag_pos varchar(1) DEFAULT 'N', flag_cotizacion varchar(1) DEFAULT 'N', flag_percepcion varchar(1) DEFAULT 'N',
     flag_honorarios varchar(1) DEFAULT 'N', flag_compra varchar(1) DEFAULT 'N', flag_gasto varchar(1) DEFAULT 'N', flag_retencion varchar(1) DEFAULT 'N',
     flag_pagoadelantado varchar(1) DEFAULT 'N', flag_letraxcobrar varchar(1) DEFAULT 'N', flag_opago varchar(1) DEFAULT 'N',
-    flag_fact_electronica varchar(1) DEFAULT 'N', flag_requerimiento varchar(1) DEFAULT 'N', flag_oc varchar(1) DEFAULT 'N');
+    flag_fact_electronica varchar(1) DEFAULT 'N', flag_requerimiento varchar(1) DEFAULT 'N', flag_oc varchar(1) DEFAULT 'N',
+    flag_notaventa varchar(1) DEFAULT 'N');
 
 CREATE TABLE IF NOT EXISTS mb_demo.documento_motivo (
     codigo_documento varchar(3) NOT NULL, codigo_motivo varchar(5) NOT NULL, motivo varchar(150), abreviado varchar(30), cuenta varchar(20), idmovimiento int,
