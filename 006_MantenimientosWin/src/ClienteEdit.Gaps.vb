@@ -51,6 +51,7 @@ Partial Public Class ClienteEdit
                 rgSexo.EditValue = BE.Sexo
                 deFechaNacimiento.EditValue = BE.fecha_nac
                 txtUbigeo.EditValue = BE.Ubigeo
+                If Len(BE.Ubigeo) = 6 Then CargarUbigeo(If(Val(BE.Codigo_Pais) > 0, CStr(BE.Codigo_Pais), "167"), BE.Ubigeo)
                 txtObservacion.EditValue = BE.observacion
                 cbZona.EditValue = BE.idzona
                 cbArea.EditValue = BE.idarea
@@ -71,6 +72,19 @@ Partial Public Class ClienteEdit
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
+    End Sub
+
+    ''' <summary>Shows the saved district in the Estándar pickers, as a user picks it: the country, then the department,
+    ''' province and district whose real codes are the first 2, 4 and 6 digits of the ubigeo (each pick filters the next).</summary>
+    Private Sub CargarUbigeo(ByVal Pais As String, ByVal Ubigeo As String)
+        cboPais.Codigo = Pais
+        Dim niveles = {cboDepartamento, cboProvincia, cboDistrito}
+        For i = 0 To 2
+            Dim filtro = niveles(i).Filtro
+            niveles(i).Filtro = filtro & " and codigo_ubigeo_real='" & Ubigeo.Substring(0, 2 * i + 2) & "'"
+            niveles(i).Buscar(False, "", 0)
+            niveles(i).Filtro = filtro
+        Next
     End Sub
 
 End Class

@@ -57,7 +57,7 @@ Public Class ComercialTests
     Public Sub ClienteGuardaSuZonaYSusLocalesYLaPantallaLosMuestra()
         Dim dni = CStr(New Random().Next(10000000, 99999999))
         Dim BE As New Persona_BE With {.Persona = "CLIENTE HC " & dni, .Tipo_Identidad = "02", .Numero_Identidad = dni, .Flag_PNatural = "S", .Codigo_Estado = "01",
-                                       .idzona = "2", .idarea = "2", .idmodulo = "2",
+                                       .idzona = "2", .idarea = "2", .idmodulo = "2", .Ubigeo = "150122",
                                        .Locales = New List(Of Persona_BE.LocalesBE)({New Persona_BE.LocalesBE With {.SECUENCIA = "1", .AGENCIA = "AGENCIA SUR",
                                            .DIRECCION = "AV. SUR 1", .DEPARTAMENTO = "LIMA", .PROVINCIA = "LIMA", .DISTRITO = "CHORRILLOS", .ZONA = "LIMA SUR",
                                            .IDAGENCIA = "1", .IDZONA = "2", .UBIGEO = "150108"}})}
@@ -70,6 +70,7 @@ Public Class ComercialTests
                 Assert.Equal("LIMA SUR", Ctl(pantalla, "cbZona").Text)
                 Assert.Equal("CHORRILLOS", Ctl(pantalla, "cbArea").Text)
                 Assert.Equal(1, Ctl(pantalla, "gvPrincipal").RowCount)
+                Assert.Equal("MIRAFLORES", Ctl(pantalla, "cboDistrito").Descripcion)   ' its saved district, so Grabar needs no new pick
                 Assert.Equal(2, CType(Ctl(pantalla, "cbZona2").Properties.DataSource, DataTable).Rows.Count)
             End Using
         Finally
