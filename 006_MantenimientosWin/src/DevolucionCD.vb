@@ -94,7 +94,8 @@ Public Class DevolucionCD
             ' Tag "1" marks a saved dialog; any other result leaves TBTemp as it was.
             If (Objeto.Tag = "1") Then
                 TBTemp = Objeto.TB.Copy
-
+                ' The dispatched transfer (now '09') gets its stock exit from the dispatched lines.
+                recepcionar()
             End If
             ' Unbinding and rebinding forces both grids to redraw. TB is not queried again here.
             gcPrincipal.DataSource = Nothing

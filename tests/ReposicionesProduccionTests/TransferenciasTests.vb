@@ -35,4 +35,16 @@ Public Class TransferenciasTests
         Assert.Equal(entrada.IdKardex, Kardex_BL.Obtener_Cabecera(id).Idkardex_destino)
     End Sub
 
+    <Fact>
+    Public Sub Generar_transferencia_CD_registra_la_transferencia_de_su_guia()
+        Dim c As New ReposicionesCabecera_BE With {.IdAlmacen_Origen = 2, .IdAlmacen_Destino = 1, .IdTipo = 3, .IdEmpresa = 1, .Codigo_Estado = "01",
+            .Fecha_Emision = Today, .Fecha_Vence = Today, .IdKardex_Origen = 777}
+        Assert.True(Kardex_BL.GenerarTransferencia(c, New List(Of ReposicionesDetalle_BE) From {
+            New ReposicionesDetalle_BE With {.Codigo_Producto = "T" & Now.Ticks, .Cantidad = 1, .Cantidad_Atendida = 1}}))
+        Dim r = Reposiciones_BL.traerReposicionesCabeceraPorID(c.IdReposicion)
+        Assert.Equal(777, r.IdKardex_Origen)
+        Assert.Equal(1, Reposiciones_BL.Listar_Todos_Detalle(c.IdReposicion).Rows.Count)
+        Assert.True(Reposiciones_BL.anular(c.IdReposicion, Reposiciones_BL.transferenciaPorCentral(Today, Today, "a.idreposicion = " & c.IdReposicion).Rows(0)("idauditoria")))
+    End Sub
+
 End Class
