@@ -11,8 +11,9 @@ Public Class ReportesPuntoVentaTests
 
     <Fact>
     Public Sub Ventas_formas_pago_cuenta_los_pagos_de_la_caja()
+        ' The change given back (000) is netted into cash.
         Dim efectivo = Importe("001"), visa = Importe("002")
-        DocumentoVenta_BL.NuevoComercial(Venta.Nueva(50, Today, "0001", Venta.Pago("001", "01", 20), Venta.Pago("002", "01", 30)), Nothing, Nothing)
+        DocumentoVenta_BL.NuevoComercial(Venta.Nueva(50, Today, "0001", Venta.Pago("001", "01", 25), Venta.Pago("000", "01", -5), Venta.Pago("002", "01", 30)), Nothing, Nothing)
         Assert.Equal(efectivo + 20D, Importe("001"))
         Assert.Equal(visa + 30D, Importe("002"))
     End Sub
