@@ -50,6 +50,8 @@ namespace RabbitMQ
                 NRO_TELEFONO = (string)o["phone"] ?? (string)envio["phone"],
                 DIRECCION_ENTREGA = ((string)envio["address1"] + " " + (string)envio["city"]).Trim(),
                 PAYMENT_GATEWAY = (string)o["gateway"],
+                IDPEDIDO_TIPO = Primero(new Pedidos_BL().listarTodosTipo().Select("descripcion = 'E-COMMERCE'"), "idpedido_tipo"),
+                IDALMACEN = Primero(Almacen_BL.Lista_CB_Externo(false, " a.almacen like '% on web%' AND A.IDALMACEN IN ( SELECT X1.IDALMACEN FROM M_SUCURSALES X1 WITH (NOLOCK) WHERE X1.IDTIPO_SUCURSAL = 9 ) ", 0).Select(), "idalmacen"),
                 Detalles = new List<Pedidos_BE.DetalleBE>()
             };
             int secuencia = 0;
@@ -90,6 +92,9 @@ namespace RabbitMQ
                 return Entero(Convert.ToString(cmd.ExecuteScalar()));
             }
         }
+
+        /// <summary>The web order's type (E-COMMERCE, which the orders screen lists it under) and warehouse (ALMACEN ON WEB of the web branch, which Facturar Pedidos lists).</summary>
+        static int Primero(System.Data.DataRow[] filas, string campo) => filas.Length == 0 ? 0 : Convert.ToInt32(filas[0][campo]);
 
         static decimal Num(JToken t) => t == null ? 0 : decimal.Parse((string)t, CultureInfo.InvariantCulture);
 

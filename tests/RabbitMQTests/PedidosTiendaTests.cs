@@ -40,6 +40,9 @@ namespace RabbitMQTests
             TelviZo.BusinessLogic.BandejaColas_BL.Actualizar(Filas("eco_shopify.77.pedidos_down", numero).Rows[0]["secuencial"], "42", "1"); // as the tray marks it
             Assert.Equal(77, Convert.ToInt32(Pedido(numero, "idecommerce")));
             Assert.Equal(11.80m, Convert.ToDecimal(Pedido(numero, "importe_total")));
+            // Listed by Pedidos under its type, and once approved by Facturar Pedidos in the web warehouse.
+            Assert.Equal("E-COMMERCE", Pedido(numero, "(SELECT t.descripcion FROM pedido_tipo t WHERE t.idpedido_tipo = pedido.idpedido_tipo)"));
+            Assert.Equal("ALMACEN ON WEB", Pedido(numero, "(SELECT x.almacen FROM almacen x WHERE x.idalmacen = pedido.idalmacen)"));
 
             // A pedidos_down message (fields by position, no line_items) is not a store's order.
             string otro = (DateTime.Now.Ticks % 100000000 + 1).ToString();
