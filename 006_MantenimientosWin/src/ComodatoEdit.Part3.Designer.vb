@@ -2,7 +2,7 @@
 ' document, date, seller, distribution order, notes) between the document row and the grid, with their captions,
 ' and docked the bars' dock controls (the bottom one holds the Agregar/Eliminar/Guardar/Salir bar).
 ' The finders' kinds follow what the code reads from them: the customer's numero_identidad and direccion, the
-' seller's code (Idvendedor) and the order's idvendedor.
+' seller's code (Idvendedor) and the order's idvendedor. The quantity column shows the line's cantidad.
 Partial Class ComodatoEdit
 
     <System.Diagnostics.DebuggerStepThrough()>
@@ -57,6 +57,7 @@ Partial Class ComodatoEdit
         Me.LabelControl7.Location = New System.Drawing.Point(470, 118)
         Me.LabelControl7.Name = "LabelControl7"
         Me.LabelControl7.Text = "Referencia :"
+        Me.ColCantidad.FieldName = "cantidad"
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()>

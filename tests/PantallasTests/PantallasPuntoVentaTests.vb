@@ -260,7 +260,7 @@ Public Class PantallasPuntoVentaTests
     End Sub
 
     ''' <summary>A new loan of assets (Comodato > Nuevo) is saved with its document, customer and seller picked in the header's finders,
-    ''' and the two returnable containers (category 06) ticked in its product picker (Agregar).</summary>
+    ''' and the two returnable containers (category 06) ticked in its product picker (Agregar), whose quantities show in the Cantidad column.</summary>
     <Fact>
     Public Sub Comodato_nuevo_se_graba_con_su_cabecera()
         Dim antes = CInt(Ejecutar("SELECT COALESCE(MAX(idcomodato), 0) FROM comodato"))
@@ -290,6 +290,7 @@ Public Class PantallasPuntoVentaTests
                                    End Sub
                 t.Start()
                 Ctl(pantalla, "btnAgregar").PerformClick()
+                Assert.Equal(3D, CDec(Ctl(pantalla, "GridView2").GetRowCellValue(0, Ctl(pantalla, "ColCantidad"))))
                 Ctl(pantalla, "btnGuardar").PerformClick()
             End Using
         End Using
