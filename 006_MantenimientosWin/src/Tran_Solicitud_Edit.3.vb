@@ -185,12 +185,12 @@ Partial Public Class Tran_Solicitud_Edit
                     TB.Rows.Add(T1)
 
                     ' Each new product gets a single distribution line carrying its full quantity,
-                    ' with warehouse 0, project 0 and the header delivery date.
+                    ' with the picker's warehouse, project 0 and the header delivery date.
                     Dim D1 As DataRow = TB_Dist.NewRow
                     D1("secuencia") = 1
                     D1("codigo_producto") = row("codigo_producto")
                     D1("partida") = Producto_Edit.Partida
-                    D1("idalmacen") = 0
+                    D1("idalmacen") = Val(Producto_Edit.Codigo_almacen)
                     D1("cantidad_solicitada") = row("cantidad")
                     D1("centro_costo") = ""
                     D1("idproyecto") = 0

@@ -152,11 +152,6 @@ Public Class Compra_Solicitud_BL
     Private Shared Sub GrabarDetalles(ByVal l As Datos.Lote, ByVal BE As Compra_Solicitud_BE, ByVal TBDist As DataTable)
         If BE.Detalles Is Nothing Then Return
         For Each d In BE.Detalles
-            l.Ejecutar("INSERT INTO compras_solicitud_detalle (idsolicitud, codigo_producto, descripcion_articulo, idalmacen, marca, flag_inafecto, cantidad_solicitada, obs_item, " &
-                       "codigo_unimed, codigo_presentacion, precio_referencial, idpersona_proveedor_ref, cantidad_proforma, cantidad_atendida, centro_costo, importe_total, fecha_entrega, " &
-                       "codigo_estado, partida, cuenta, tipo_compra) VALUES (@sol, @Codigo_Producto, @Descripcion_Articulo, @IdAlmacen, @Marca, COALESCE(@Flag_InAfecto, 'N'), " &
-                       "@Cantidad_Solicitada, @Obs_Item, @Codigo_UniMed, @Codigo_Presentacion, @Precio_Referencial, @IdPersona_Proveedor_Ref, @Cantidad_Proforma, @Cantidad_Atendida, " &
-                       "@Centro_costo, @Importe_total, @Fecha_Entrega, COALESCE(@Codigo_estado, '03'), @Partida, @Cuenta, @Tipo_compra)", Datos.DeBE(d, "@sol", BE.IdSolicitud))
             Dim dist As New List(Of Compra_Solicitud_BE.DetalleBE.DetalleDistribucionBE)
             If d.Distribuciones IsNot Nothing Then dist.AddRange(d.Distribuciones)
             If dist.Count = 0 AndAlso TBDist IsNot Nothing AndAlso TBDist.Columns.Contains("codigo_producto") Then
@@ -164,6 +159,14 @@ Public Class Compra_Solicitud_BL
                     dist.Add(Datos.Llenar(r, New Compra_Solicitud_BE.DetalleBE.DetalleDistribucionBE))
                 Next
             End If
+            ' A screen that keeps the warehouse and delivery date on the line's distributions (Tran_Solicitud_Edit) gives the line them.
+            If dist.Count > 0 AndAlso d.IdAlmacen = 0 Then d.IdAlmacen = dist(0).IdAlmacen
+            If dist.Count > 0 AndAlso d.Fecha_Entrega.Year < 1753 Then d.Fecha_Entrega = dist(0).Fecha_Entrega
+            l.Ejecutar("INSERT INTO compras_solicitud_detalle (idsolicitud, codigo_producto, descripcion_articulo, idalmacen, marca, flag_inafecto, cantidad_solicitada, obs_item, " &
+                       "codigo_unimed, codigo_presentacion, precio_referencial, idpersona_proveedor_ref, cantidad_proforma, cantidad_atendida, centro_costo, importe_total, fecha_entrega, " &
+                       "codigo_estado, partida, cuenta, tipo_compra) VALUES (@sol, @Codigo_Producto, @Descripcion_Articulo, @IdAlmacen, @Marca, COALESCE(@Flag_InAfecto, 'N'), " &
+                       "@Cantidad_Solicitada, @Obs_Item, @Codigo_UniMed, @Codigo_Presentacion, @Precio_Referencial, @IdPersona_Proveedor_Ref, @Cantidad_Proforma, @Cantidad_Atendida, " &
+                       "@Centro_costo, @Importe_total, @Fecha_Entrega, COALESCE(@Codigo_estado, '03'), @Partida, @Cuenta, @Tipo_compra)", Datos.DeBE(d, "@sol", BE.IdSolicitud))
             Dim n = 0
             For Each z In dist
                 n += 1
@@ -172,6 +175,8 @@ Public Class Compra_Solicitud_BL
                            "@Fecha_Entrega, @IdCentroGestion, @Porcentaje, @Importe)", Datos.DeBE(z, "@sol", BE.IdSolicitud, "@prod", d.Codigo_Producto, "@n", n))
             Next
         Next
+        l.Ejecutar("UPDATE compras_solicitud_cabecera SET fecha_entrega = (SELECT MAX(x.fecha_entrega) FROM compras_solicitud_detalle x WHERE x.idsolicitud = @id) " &
+                   "WHERE idsolicitud = @id AND fecha_entrega IS NULL", "@id", BE.IdSolicitud)
     End Sub
 
     Public Shared Function Anula(ByVal IdSolicitud As Object, ByVal IdAuditoria As Object) As Boolean

@@ -50,4 +50,18 @@ Public Class SolicitudTests
         Assert.Equal(producto, resumen("codigo_producto"))
     End Sub
 
+    ''' <summary>Solicitudes (Tran_Solicitud_Edit) keeps each line's warehouse and delivery date on its distribution: the line and
+    ''' the header are saved with them.</summary>
+    <Fact>
+    Public Sub Linea_toma_almacen_y_entrega_de_su_distribucion()
+        Dim BE As New Compra_Solicitud_BE With {.Fecha_Solicitud = Today, .Codigo_moneda = "01", .Codigo_Estado = "03"}
+        BE.Detalles = New List(Of Compra_Solicitud_BE.DetalleBE) From {New Compra_Solicitud_BE.DetalleBE With {.Codigo_Producto = "P" & Now.Ticks, .Descripcion_Articulo = "PAPEL",
+                      .Cantidad_Solicitada = 2, .Codigo_UniMed = "01", .Distribuciones = New List(Of Compra_Solicitud_BE.DetalleBE.DetalleDistribucionBE) From {
+                      New Compra_Solicitud_BE.DetalleBE.DetalleDistribucionBE With {.IdAlmacen = 1, .Cantidad_Solicitada = 2, .Fecha_Entrega = Today.AddDays(5)}}}}
+        Dim guardado = Compra_Solicitud_BL.Obtener_Cabecera(Compra_Solicitud_BL.Nuevo(BE, Nothing))
+        Assert.Equal(Today.AddDays(5), guardado.Fecha_entrega)
+        Assert.Equal(1, guardado.Detalles(0).IdAlmacen)
+        Assert.Equal(Today.AddDays(5), guardado.Detalles(0).Fecha_Entrega)
+    End Sub
+
 End Class
