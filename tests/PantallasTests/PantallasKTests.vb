@@ -40,6 +40,9 @@ Public Class PantallasKTests
             ' Ten sent, four invoiced before: the invoice takes the six left, and the guide has none left.
             Assert.Equal(6D, CDec(Ejecutar("SELECT cantidad FROM detalle_documento WHERE idtransaccion = @t AND codigo_producto = '1000100001'", "@t", idt)))
             Assert.Equal(10D, CDec(Ejecutar("SELECT cantidad_facturada FROM detalle_kardex WHERE idkardex = @k", "@k", id)))
+            ' The invoice takes its series' number, so the next invoice is offered the one after it.
+            Assert.Equal(CInt(Ejecutar("SELECT numero_documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt)),
+                         CInt(Ejecutar("SELECT s.numero_actual FROM documento_serie s JOIN cabecera_documento c ON c.codigo_documento = s.codigo_documento AND c.numero_serie = s.numero_serie WHERE c.idtransaccion = @t", "@t", idt)))
         Finally
             If idt IsNot Nothing Then
                 Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @t", "@t", idt)
