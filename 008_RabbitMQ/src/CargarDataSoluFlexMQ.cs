@@ -51,6 +51,7 @@ namespace RabbitMQ
                 DIRECCION_ENTREGA = ((string)envio["address1"] + " " + (string)envio["city"]).Trim(),
                 PAYMENT_GATEWAY = (string)o["gateway"],
                 IDPEDIDO_TIPO = Primero(new Pedidos_BL().listarTodosTipo().Select("descripcion = 'E-COMMERCE'"), "idpedido_tipo"),
+                IDPERSONA = Cliente((string)(o["billing_address"] ?? new JObject())["company"]),
                 IDALMACEN = Primero(Almacen_BL.Lista_CB_Externo(false, " a.almacen like '% on web%' AND A.IDALMACEN IN ( SELECT X1.IDALMACEN FROM M_SUCURSALES X1 WITH (NOLOCK) WHERE X1.IDTIPO_SUCURSAL = 9 ) ", 0).Select(), "idalmacen"),
                 Detalles = new List<Pedidos_BE.DetalleBE>()
             };
@@ -95,6 +96,13 @@ namespace RabbitMQ
 
         /// <summary>The web order's type (E-COMMERCE, which the orders screen lists it under) and warehouse (ALMACEN ON WEB of the web branch, which Facturar Pedidos lists).</summary>
         static int Primero(System.Data.DataRow[] filas, string campo) => filas.Length == 0 ? 0 : Convert.ToInt32(filas[0][campo]);
+
+        /// <summary>The customer whose document (DNI/RUC) the order's billing company gives, else the one "various" customer.</summary>
+        static int Cliente(string documento)
+        {
+            int id = string.IsNullOrWhiteSpace(documento) ? 0 : Persona_BL.Obtener_IdPersona(1, "N", "", documento.Trim());
+            return id != 0 ? id : Persona_BL.Obtener_IdPersona(1, "S", "", "");
+        }
 
         static decimal Num(JToken t) => t == null ? 0 : decimal.Parse((string)t, CultureInfo.InvariantCulture);
 

@@ -32,7 +32,7 @@ namespace RabbitMQTests
         public void PedidoDeLaTiendaGuardaSuTiendaYOtroMensajeNoEsPedido()
         {
             string numero = (DateTime.Now.Ticks % 100000000).ToString();
-            string pedido = "{\"order_number\":" + numero + ",\"name\":\"#" + numero + "\",\"currency\":\"USD\",\"total_price\":\"11.80\",\"total_tax\":\"1.80\"," +
+            string pedido = "{\"order_number\":" + numero + ",\"name\":\"#" + numero + "\",\"currency\":\"USD\",\"total_price\":\"11.80\",\"total_tax\":\"1.80\",\"billing_address\":{\"company\":\"20601234565\"}," +
                             "\"line_items\":[{\"sku\":\"P001\",\"title\":\"CUADERNO\",\"quantity\":2,\"price\":\"5.00\"}]}";
             new DescargarColaMQPedidosEC().Nuevo(pedido, "eco_shopify.77.pedidos_down", ConexionMQ, "CAJA-01");
 
@@ -42,6 +42,7 @@ namespace RabbitMQTests
             Assert.Equal(11.80m, Convert.ToDecimal(Pedido(numero, "importe_total")));
             // Listed by Pedidos under its type, and once approved by Facturar Pedidos in the web warehouse.
             Assert.Equal("E-COMMERCE", Pedido(numero, "(SELECT t.descripcion FROM pedido_tipo t WHERE t.idpedido_tipo = pedido.idpedido_tipo)"));
+            Assert.Equal("20601234565", Pedido(numero, "(SELECT p.numero_identidad FROM persona p WHERE p.idpersona = pedido.idpersona)"));
             Assert.Equal("ALMACEN ON WEB", Pedido(numero, "(SELECT x.almacen FROM almacen x WHERE x.idalmacen = pedido.idalmacen)"));
 
             // A pedidos_down message (fields by position, no line_items) is not a store's order.
