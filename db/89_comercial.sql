@@ -15,3 +15,7 @@ INSERT INTO mb_demo.m_sucursales (idsucursal, sucursal, abreviado, nombre_tienda
     codigo_marca, idtipo_sucursal, tipo_sucursal, codigo_punto_emision, fecha_inicio, codigo_estado) VALUES
     (2, 'TIENDA ON WEB', 'WEB', 'TIENDA ON WEB', 'AV. PRINCIPAL 123, LIMA', 1, 91, 3, 1, 1, '0102', 1, 9, 9, 2, '2020-01-01', '01') ON CONFLICT DO NOTHING;
 SELECT setval(pg_get_serial_sequence('mb_demo.m_sucursales', 'idsucursal'), GREATEST(2, (SELECT MAX(idsucursal) FROM mb_demo.m_sucursales)));
+-- The web branch's own series, which FacturarPedidos offers for the documents and the exit guide of its warehouse.
+INSERT INTO mb_demo.documento_serie (codigo_documento, numero_serie, serie, idsucursal, idempresa, numero_actual, numero_items, abreviado, flag_predeterminado, tipo_impresion, codigo_estado) VALUES
+    ('001', 2, 'F002', 2, 1, 0, 30, 'FAC', 'S', 'A4', '01'), ('003', 2, 'B002', 2, 1, 0, 30, 'BOL', 'S', 'A4', '01'),
+    ('005', 2, 'T002', 2, 1, 0, 30, 'GR', 'S', 'A4', '01') ON CONFLICT DO NOTHING;

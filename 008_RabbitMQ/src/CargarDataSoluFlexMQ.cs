@@ -66,6 +66,7 @@ namespace RabbitMQ
                     PRODUCTO = (string)l["title"],
                     CANTIDAD = cantidad,
                     PRECIO_UNITARIO = precio,
+                    PRECIO_PUBLICO = precio,
                     DESCUENTO = descuento,
                     IMPORTE_TOTAL = cantidad * precio - descuento,
                     IDEMPRESA = be.IDEMPRESA

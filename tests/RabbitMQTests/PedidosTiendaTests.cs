@@ -43,6 +43,7 @@ namespace RabbitMQTests
             // Listed by Pedidos under its type, and once approved by Facturar Pedidos in the web warehouse.
             Assert.Equal("E-COMMERCE", Pedido(numero, "(SELECT t.descripcion FROM pedido_tipo t WHERE t.idpedido_tipo = pedido.idpedido_tipo)"));
             Assert.Equal("20601234565", Pedido(numero, "(SELECT p.numero_identidad FROM persona p WHERE p.idpersona = pedido.idpersona)"));
+            Assert.Equal(5.00m, Convert.ToDecimal(Pedido(numero, "(SELECT d.precio_publico FROM pedido_detalle d WHERE d.idpedido = pedido.idpedido)"))); // the price Facturar Pedidos bills
             Assert.Equal("ALMACEN ON WEB", Pedido(numero, "(SELECT x.almacen FROM almacen x WHERE x.idalmacen = pedido.idalmacen)"));
 
             // A pedidos_down message (fields by position, no line_items) is not a store's order.
