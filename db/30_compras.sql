@@ -10,9 +10,11 @@ ON CONFLICT (codigo_documento) DO NOTHING;
 INSERT INTO mb_demo.estado (codigo_estado, estado, abreviado) VALUES
     ('30', 'RECHAZADO', 'RECH'), ('36', 'TOTAL EN OC', 'TOT.OC'), ('40', 'LIQUIDADO', 'LIQ')
 ON CONFLICT (codigo_estado) DO NOTHING;
--- What the demo supplier sells (the order's product picker lists a supplier's products)
+-- What the demo supplier sells (the order's product picker lists a supplier's products); the boxes are bought in dollars
+-- (an order in dollars, which an import costs)
 INSERT INTO mb_demo.producto_compra (codigo_producto, codigo_compra, idpersona, codigo_moneda_compra, precio_compra) VALUES
-    ('1000100001', 'PD-1000100001', 2, '01', 25), ('1000100002', 'PD-1000100002', 2, '01', 27), ('2000100001', 'PD-2000100001', 2, '01', 40)
+    ('1000100001', 'PD-1000100001', 2, '01', 25), ('1000100002', 'PD-1000100002', 2, '01', 27), ('2000100001', 'PD-2000100001', 2, '01', 40),
+    ('6000100001', 'PD-6000100001', 2, '02', 4)
 ON CONFLICT (codigo_producto, codigo_compra) DO NOTHING;
 
 CREATE TABLE IF NOT EXISTS mb_demo.compras_solicitud_cabecera (
