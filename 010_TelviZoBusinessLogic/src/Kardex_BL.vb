@@ -120,12 +120,13 @@ Public Class Kardex_BL
         BE.IdKardex = l.Insertar("INSERT INTO kardex (idempresa, idalmacen, codigo_documento, numero_serie, numero_documento, fecha, fecha_traslado, idmovimiento, " &
             "tipo_movimiento, tipo_persona, idpersona, nombre, codigo_moneda, tipo_cambio_almacen, idalmacen_origen, idalmacen_destino, idkardex_referencia, " &
             "idkardex_origen, idkardex_consignacion, idtransaccion, idreposicion, idtransformacion, idinventario, idvendedor, idobra, idot, codigo_transportista, " &
-            "direccion_entrega, codigo_documento_factura, numero_documento_factura, flag_consignacion, folio, glosa, codigo_estado, usuario_creador, idauditoria) VALUES " &
+            "direccion_entrega, codigo_documento_factura, numero_documento_factura, flag_consignacion, folio, glosa, codigo_estado, usuario_creador, idauditoria, iddistribucion) VALUES " &
             "(COALESCE(NULLIF(@idempresa, 0), @emp), @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, @Fecha, @Fecha_traslado, @IdMovimiento, " &
             "@Tipo_movimiento, @Tipo_Persona, @IdPersona, @Nombre, @Codigo_Moneda, @Tipo_Cambio_Almacen, NULLIF(@idalmacen_origen, 0), NULLIF(@Idalmacen_destino, 0), " &
             "NULLIF(@ref, 0), NULLIF(@Idkardex_origen, 0), NULLIF(@Idkardex_consignacion, 0), NULLIF(@Idtransaccion, 0), NULLIF(@idreposicion, 0), " &
             "NULLIF(@Idtransformacion, 0), NULLIF(@Idinventario, 0), NULLIF(@Idvendedor, 0), NULLIF(@Idobra, 0), NULLIF(@IDOT, 0), @Codigo_Transportista, " &
-            "@Direccion_entrega, @Codigo_Documento_Factura, @Numero_Documento_Factura, COALESCE(@Flag_consignacion, 'N'), @folio, @Glosa, @Codigo_Estado, @u, @IdAuditoria)",
+            "@Direccion_entrega, @Codigo_Documento_Factura, @Numero_Documento_Factura, COALESCE(@Flag_consignacion, 'N'), @folio, @Glosa, @Codigo_Estado, @u, @IdAuditoria, " &
+            "COALESCE(CAST(NULLIF(@Iddistribucion, '') AS int), 0))",
             Datos.DeBE(BE, "@emp", Datos.IdEmpresa(), "@u", Datos.Usuario(), "@ref", 0))
         Dim n = 0
         For Each d In If(BE.Detalles, New List(Of Kardex_BE.DetalleBE))
@@ -188,13 +189,14 @@ Public Class Kardex_BL
 
     Private Shared Sub Reemplazar(l As Datos.Lote, BE As Kardex_BE)
         Dim idk = BE.IdKardex, aud = l.Auditar(BE.IdAuditoria, "MODIFICACION")
-        Dim viejo = l.Tabla("SELECT numero_documento, tipo_movimiento FROM kardex WHERE idkardex = @k", "@k", idk)
+        Dim viejo = l.Tabla("SELECT numero_documento, tipo_movimiento, COALESCE(iddistribucion, 0) AS iddistribucion FROM kardex WHERE idkardex = @k", "@k", idk)
         If viejo.Rows.Count = 0 Then Return
         Saldos(l, idk, -1)
         l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", idk)
         l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", idk)
         BE.IdAuditoria = aud
         If BE.Numero_Documento = 0 Then BE.Numero_Documento = Id(viejo.Rows(0)("numero_documento"))
+        If Val(BE.Iddistribucion) = 0 Then BE.Iddistribucion = CStr(viejo.Rows(0)("iddistribucion"))
         Grabar(l, BE, False)
         l.Ejecutar("UPDATE detalle_kardex SET idkardex = @id WHERE idkardex = @n", "@id", idk, "@n", BE.IdKardex)
         l.Ejecutar("UPDATE kardex SET idkardex = @id WHERE idkardex = @n", "@id", idk, "@n", BE.IdKardex)

@@ -99,9 +99,9 @@ Public Class PantallasDistribucionTests
     Public Sub Analisis_de_distribucion_lista_las_guias_de_las_ordenes()
         Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA ANALISIS"})
         OrdenDistribucion_BL.activarOD(od)
-        Dim idk = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 2, .IdMovimiento = 2, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .IdPersona = 15,
+        ' The guide carries its order (as Mov. Internos saves it, with the OD picked).
+        Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 2, .IdMovimiento = 2, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .IdPersona = 15, .Iddistribucion = CStr(od),
             .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Cantidad = 4}})}, Nothing, Nothing, Nothing, Nothing)
-        OrdenDistribucion_BL.actualizaKardexConNuevaOD(0, od, idk, "N")
         Using pantalla As New AnalisisDistribucion
             pantalla.Show()
             pantalla.hilo_inicio()
