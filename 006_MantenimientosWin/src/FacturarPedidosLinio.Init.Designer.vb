@@ -337,6 +337,7 @@ Partial Class FacturarPedidosLinio
         Me.LabelControl10.Text = "Cliente :"
         Me.busCliente2.Location = New System.Drawing.Point(108, 40)
         Me.busCliente2.Name = "busCliente2"
+        Me.busCliente2.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Cliente
         Me.busCliente2.Size = New System.Drawing.Size(150, 22)
         Me.LabelControl14.Location = New System.Drawing.Point(265, 43)
         Me.LabelControl14.Name = "LabelControl14"
@@ -413,6 +414,7 @@ Partial Class FacturarPedidosLinio
         Me.LabelControl7.Text = "Vendedor :"
         Me.cboVendedor.Location = New System.Drawing.Point(873, 430)
         Me.cboVendedor.Name = "cboVendedor"
+        Me.cboVendedor.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Vendedor
         Me.cboVendedor.Size = New System.Drawing.Size(150, 22)
         Me.LabelControl4.Location = New System.Drawing.Point(10, 461)
         Me.LabelControl4.Name = "LabelControl4"
@@ -444,6 +446,7 @@ Partial Class FacturarPedidosLinio
         Me.deFechaEmision.Size = New System.Drawing.Size(150, 22)
         Me.busDocumento.Location = New System.Drawing.Point(108, 486)
         Me.busDocumento.Name = "busDocumento"
+        Me.busDocumento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Documento
         Me.busDocumento.Size = New System.Drawing.Size(150, 22)
         Me.LabelControl8.Location = New System.Drawing.Point(775, 461)
         Me.LabelControl8.Name = "LabelControl8"
@@ -468,6 +471,7 @@ Partial Class FacturarPedidosLinio
         Me.btnCliente.Text = "Cliente"
         Me.busCliente.Location = New System.Drawing.Point(108, 514)
         Me.busCliente.Name = "busCliente"
+        Me.busCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Cliente
         Me.busCliente.Size = New System.Drawing.Size(150, 22)
         Me.LabelControl13.Location = New System.Drawing.Point(265, 489)
         Me.LabelControl13.Name = "LabelControl13"
