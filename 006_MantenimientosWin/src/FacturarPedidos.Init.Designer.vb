@@ -439,7 +439,7 @@ Partial Class FacturarPedidos
         Me.deFechaEmision.Size = New System.Drawing.Size(150, 22)
         Me.busDocumento.Location = New System.Drawing.Point(108, 486)
         Me.busDocumento.Name = "busDocumento"
-        Me.busDocumento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Documento
+        Me.busDocumento.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Documento_Venta
         Me.busDocumento.Size = New System.Drawing.Size(150, 22)
         Me.LabelControl8.Location = New System.Drawing.Point(775, 461)
         Me.LabelControl8.Name = "LabelControl8"
