@@ -8,14 +8,8 @@ dotnet build 006_MantenimientosWin/src/MantenimientosWin.vbproj -nologo -v q -cl
 bash stubs/SqlServer/start.sh
 bash stubs/RabbitMQ/start.sh
 bash stubs/WhatsApp/start.sh
-grep -o '/var/lib/telvizo/[^"]*' 006_MantenimientosWin/src/App.config | sort -u | xargs mkdir -p
-# The settings files C:\Torberio-Data\Conx.ini (this machine's server) and Update.ini (the export folder RUTA, with
-# its ZIP folder) beside the program: Mono tests such a name as written and opens it below the folder C:/Torberio-Data.
-for f in Conx.ini Update.ini; do d=006_MantenimientosWin/src/bin/Debug; mkdir -p "$d/C:/Torberio-Data"
-  cp "006_MantenimientosWin/src/Torberio-Data/$f" "$d/C:/Torberio-Data/$f"; cp "$d/C:/Torberio-Data/$f" "$d/C:\\Torberio-Data\\$f"; done
-mkdir -p "$(sed -n 's/^RUTA=//p' 006_MantenimientosWin/src/Torberio-Data/Update.ini)/ZIP"
-# The company's certificate with which SPM signs the electronic tickets (a self-signed stand-in, made once).
-bash stubs/Certificado/crear.sh >/dev/null
+# The folders its settings name, the company's certificate and its C:\Torberio-Data settings files.
+bash preparar.sh 006_MantenimientosWin/src/bin/Debug
 export MONO_IOMAP=all
 # The ticket printer that the code reaches through Shell("print /d:..."): the spool stand-in of stubs/Print.
 export PATH="$PWD/stubs/Print:$PATH"

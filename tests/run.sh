@@ -10,11 +10,8 @@ dotnet build TelviZo.sln -nologo -v q -clp:ErrorsOnly || { echo "0 passed, 1 fai
 bash stubs/SqlServer/start.sh >/dev/null || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/RabbitMQ/start.sh || { echo "0 passed, 1 failed"; exit 1; }
 bash stubs/WhatsApp/start.sh >/dev/null || { echo "0 passed, 1 failed"; exit 1; }
-# What start.sh prepares for the program: the folders its settings name and the company's certificate.
-grep -o '/var/lib/telvizo/[^"]*' 006_MantenimientosWin/src/App.config | sort -u | xargs mkdir -p
-bash stubs/Certificado/crear.sh >/dev/null
-# start.sh's settings files C:\Torberio-Data\*.ini, beside each test assembly (Mono tests the name as written, opens it below C:/Torberio-Data).
-for d in tests/*/bin/Debug; do for f in 006_MantenimientosWin/src/Torberio-Data/*.ini; do mkdir -p "$d/C:/Torberio-Data"; cp "$f" "$d/C:/Torberio-Data/"; cp "$f" "$d/C:\\Torberio-Data\\${f##*/}"; done; done
+# What start.sh prepares for the program, with the settings files beside each test assembly.
+bash preparar.sh tests/*/bin/Debug || { echo "0 passed, 1 failed"; exit 1; }
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :91 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!
   export DISPLAY=:91; trap 'kill $xvfb' EXIT
