@@ -662,6 +662,7 @@ Partial Class FacturarPedidos
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
+        Me.rgDocumentoAlmacen.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("005", "Guia de Remision"), New DevExpress.XtraEditors.Controls.RadioGroupItem("008", "Salida de Mercaderia")})
         Me.ClientSize = New System.Drawing.Size(1040, 668)
         Me.Name = "FacturarPedidos"
         Me.Text = "Facturar Pedidos"

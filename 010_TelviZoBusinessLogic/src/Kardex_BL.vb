@@ -139,6 +139,9 @@ Public Class Kardex_BL
                 Datos.DeBE(d, "@k", BE.IdKardex, "@n", If(d.Secuencia > 0, d.Secuencia, n)))
         Next
         Saldos(l, BE.IdKardex, 1)
+        ' A guide moves its series on to the number used, as the sales documents do.
+        If BE.Codigo_Documento = "005" Then l.Ejecutar("UPDATE documento_serie SET numero_actual = @n WHERE codigo_documento = '005' AND numero_serie = @s AND COALESCE(numero_actual, 0) < @n",
+                                                      "@n", BE.Numero_Documento, "@s", BE.Numero_Serie)
         Return BE.IdKardex
     End Function
 

@@ -9,7 +9,7 @@ Public Class Pedidos_BL
         "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total END AS importe_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE 0 END AS importe_dolares, " &
         "a.porcentaje_impuesto AS igv, COALESCE(a.comentario, '') AS comentario, a.direccion_entrega, a.orden_cliente, a.codigo_estado, e.estado, a.flag_aprobado, a.fecha_aprobacion, a.usuario_aprobador, " &
         "a.idecommerce AS IDECOMMERCE, a.idorder AS IDORDER, a.idpedido_tipo AS IDPEDIDO_TIPO, t.descripcion AS tipo, a.idinterface_pedido AS IDINTERFACE_PEDIDO, a.idusuario, " &
-        "a.idusuario AS usuario_creacion, a.obs_rechazado, a.idauditoria, a.idsucursal, a.porc_descuento, a.flag_cola, COALESCE(a.payment_gateway, '') AS payment_gateway, COALESCE(a.flag_precio_imponible, 'N') AS flag_precio_imponible, (SELECT SUM(x.cantidad) FROM pedido_detalle x WHERE x.idpedido = a.idpedido) AS cantidad " &
+        "a.idusuario AS usuario_creacion, a.obs_rechazado, a.idauditoria, a.idsucursal, a.porc_descuento, a.flag_cola, COALESCE(a.codigo_documento_generar, '') AS codigo_documento_generar, COALESCE(a.payment_gateway, '') AS payment_gateway, COALESCE(a.flag_precio_imponible, 'N') AS flag_precio_imponible, (SELECT SUM(x.cantidad) FROM pedido_detalle x WHERE x.idpedido = a.idpedido) AS cantidad " &
         "FROM pedido a LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN almacen al ON al.idalmacen = a.idalmacen " &
         "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN forma_pago f ON f.codigo_forpag = a.codigo_forpag " &
         "LEFT JOIN vendedor v ON v.codigo_vendedor = a.idvendedor LEFT JOIN zona_comercial z ON z.idzona = v.idzona LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
@@ -196,16 +196,20 @@ Public Class Pedidos_BL
         Return Datos.Tabla(Cabecera & " AND a.codigo_estado = '29' AND a.usuario_aprobador = @u ORDER BY a.fecha", "@u", Codigo_Usuario)
     End Function
 
+    ''' <summary>Approves an order sent to approval; the approved order is what the caller publishes on pedidos_up (General.ListaDetMQ_Pedido_Aprobar).</summary>
     Public Function aprobarPedido(ByVal Idpedido As Object, ByVal IdAuditoria As Object) As Boolean
         Dim aud = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "APROBACION")
-        Return Datos.Ejecutar("UPDATE pedido SET codigo_estado = '25', flag_aprobado = 'S', fecha_aprobacion = CURRENT_TIMESTAMP, idauditoria = @aud " &
-                              "WHERE idpedido = @id AND codigo_estado = '29'", "@aud", aud, "@id", CInt(Val(If(Idpedido, 0)))) > 0
+        Dim ok = Datos.Ejecutar("UPDATE pedido SET codigo_estado = '25', flag_aprobado = 'S', fecha_aprobacion = CURRENT_TIMESTAMP, idauditoria = @aud " &
+                                "WHERE idpedido = @id AND codigo_estado = '29'", "@aud", aud, "@id", CInt(Val(If(Idpedido, 0)))) > 0
+        General.ListaDetMQ_Pedido_Aprobar = traerPedidoPorId(Idpedido)
+        Return ok
     End Function
 
     Public Sub desaprobarPedido(ByVal Idpedido As Object, ByVal IdAuditoria As Object, ByVal Motivo As String)
         Dim aud = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "DESAPROBACION", Motivo)
         Datos.Ejecutar("UPDATE pedido SET codigo_estado = '01', flag_aprobado = 'N', obs_rechazado = @m, idauditoria = @aud WHERE idpedido = @id",
                        "@m", Motivo, "@aud", aud, "@id", CInt(Val(If(Idpedido, 0))))
+        General.ListaDetMQ_Pedido_Desaprobar = traerPedidoPorId(Idpedido)
     End Sub
 
     Public Sub desaprobarPedido2(ByVal Idorder As Object, ByVal Idecommerce As Object, ByVal Idpedido As Object, ByVal IdAuditoria As Object, ByVal Motivo As String)
@@ -216,7 +220,9 @@ Public Class Pedidos_BL
 
     Public Function Anula(ByVal Idpedido As Object, ByVal IdAuditoria As Object) As Boolean
         Dim aud = Datos.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULACION")
-        Return Datos.Ejecutar("UPDATE pedido SET codigo_estado = '05', idauditoria = @aud WHERE idpedido = @id", "@aud", aud, "@id", CInt(Val(If(Idpedido, 0)))) > 0
+        Dim ok = Datos.Ejecutar("UPDATE pedido SET codigo_estado = '05', idauditoria = @aud WHERE idpedido = @id", "@aud", aud, "@id", CInt(Val(If(Idpedido, 0)))) > 0
+        General.ListaDetMQ_Pedido_Anular = traerPedidoPorId(Idpedido)
+        Return ok
     End Function
 
     Public Sub Anula2(ByVal Idorder As Object, ByVal Idecommerce As Object, ByVal Idpedido As Object, ByVal IdAuditoria As Object)

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Mantenimientos.Win
 Imports TelviZo.BusinessLogic
 
-''' <summary>Invoicing dispatch guides (FacturarGuias) and the company filter of FacturarPedidosLinio (part K).</summary>
+''' <summary>Invoicing dispatch guides (FacturarGuias), approved web orders (FacturarPedidos) and the company filter of FacturarPedidosLinio (part K).</summary>
 Public Class PantallasKTests
 
     Public Sub New()
@@ -51,6 +51,56 @@ Public Class PantallasKTests
             End If
             Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", id)
             Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FacturarPedidosFacturaElPedidoWebAprobadoConSuGuia()
+        ' A web order of the customer without a delivery address, in the web warehouse, with no document to generate yet.
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 15, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2, .CODIGO_MONEDA = "01", .IMPORTE_TOTAL = 177,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 3, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 177}})}
+        Dim BL As New Pedidos_BL
+        BL.nuevo(BE)
+        BL.envioAprobacion(BE.IDPEDIDO, "ADMIN")
+        Assert.True(BL.aprobarPedido(BE.IDPEDIDO, 0))
+        ' The approved order is what the approval tray publishes on pedidos_up.
+        Assert.Equal(BE.IDPEDIDO, General.ListaDetMQ_Pedido_Aprobar.IDPEDIDO)
+        Dim idt As Object = Nothing
+        Try
+            Using pantalla As New FacturarPedidos
+                pantalla.Show()
+                Dim tb = BL.TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & BE.IDPEDIDO)
+                tb.Columns.Add("ok", GetType(Boolean))
+                pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+                Ctl(pantalla, "gcPrincipal").DataSource = tb
+                pantalla.verDetalle()
+                Dim hasta = Now.AddSeconds(20)
+                While Ctl(pantalla, "gvDetalle").RowCount = 0 AndAlso Now < hasta
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+                Ctl(pantalla, "busDocumento").Codigo = "001"
+                Ctl(pantalla, "cboMotivo").EditValue = "01"
+                Ctl(pantalla, "rgDocumentoAlmacen").EditValue = "005"
+                Ctl(pantalla, "cbFormaPago").EditValue = "001"
+                Dim guia = CInt(Ctl(pantalla, "txtNumeroDocumentoAlmacen").EditValue)
+                pantalla.Grabar_Venta()
+                idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+                Assert.NotNull(idt)
+                Assert.Equal(177D, CDec(Ejecutar("SELECT importe_total FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt)))
+                ' The goods leave the web warehouse on a guide, and the guide's series moves on to its number.
+                Assert.Equal(3D, CDec(Ejecutar("SELECT d.cantidad FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idtransaccion = @t AND k.codigo_documento = '005' AND k.idalmacen = 91", "@t", idt)))
+                Assert.Equal(guia, CInt(Ejecutar("SELECT s.numero_actual FROM documento_serie s JOIN kardex k ON k.codigo_documento = s.codigo_documento AND k.numero_serie = s.numero_serie WHERE k.idtransaccion = @t", "@t", idt)))
+            End Using
+        Finally
+            If idt IsNot Nothing Then
+                Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE idtransaccion = @t)", "@t", idt)
+                Ejecutar("DELETE FROM kardex WHERE idtransaccion = @t", "@t", idt)
+                Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @t", "@t", idt)
+                Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt)
+            End If
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
         End Try
     End Sub
 
