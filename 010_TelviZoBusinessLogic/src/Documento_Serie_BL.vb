@@ -68,4 +68,10 @@ Public Class Documento_Serie_BL
         Return BE
     End Function
 
+    ''' <summary>Moves the series on to Numero when a document used it (never back), in the lote that saves the document.</summary>
+    Friend Shared Sub Avanzar(ByVal l As Datos.Lote, ByVal Codigo_Documento As String, ByVal Numero_Serie As Integer, ByVal Numero As Integer)
+        l.Ejecutar("UPDATE documento_serie SET numero_actual = @n WHERE codigo_documento = @d AND numero_serie = @s AND COALESCE(numero_actual, 0) < @n",
+                   "@n", Numero, "@d", Codigo_Documento, "@s", Numero_Serie)
+    End Sub
+
 End Class

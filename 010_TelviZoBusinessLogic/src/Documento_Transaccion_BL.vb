@@ -154,8 +154,7 @@ Public Class Documento_Transaccion_BL
                 Datos.DeBE(BE, "@doc", Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
             Lineas(l, BE, BEMovimientos)
             ' The series moves on to the number used, as the POS sale's does.
-            l.Ejecutar("UPDATE documento_serie SET numero_actual = @n WHERE codigo_documento = @d AND numero_serie = @s AND COALESCE(numero_actual, 0) < @n",
-                       "@n", BE.Numero_Documento, "@d", BE.Codigo_Documento, "@s", BE.Numero_Serie)
+            Documento_Serie_BL.Avanzar(l, BE.Codigo_Documento, BE.Numero_Serie, BE.Numero_Documento)
             l.Confirmar()
         End Using
         If BE_Kardex IsNot Nothing Then

@@ -140,8 +140,7 @@ Public Class Kardex_BL
         Next
         Saldos(l, BE.IdKardex, 1)
         ' A guide moves its series on to the number used, as the sales documents do.
-        If BE.Codigo_Documento = "005" Then l.Ejecutar("UPDATE documento_serie SET numero_actual = @n WHERE codigo_documento = '005' AND numero_serie = @s AND COALESCE(numero_actual, 0) < @n",
-                                                      "@n", BE.Numero_Documento, "@s", BE.Numero_Serie)
+        If BE.Codigo_Documento = "005" Then Documento_Serie_BL.Avanzar(l, "005", BE.Numero_Serie, BE.Numero_Documento)
         Return BE.IdKardex
     End Function
 
