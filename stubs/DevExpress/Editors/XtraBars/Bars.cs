@@ -180,6 +180,7 @@ namespace DevExpress.XtraBars
         public virtual void PerformClick(BarItemLink link)
         {
             if (!enabled) return;
+            Manager?.PostEdits(Manager.Form);
             var e = new ItemClickEventArgs(this, link);
             OnClick(e);
             ItemClick?.Invoke(this, e);
@@ -571,6 +572,14 @@ namespace DevExpress.XtraBars
                 form = value;
                 if (form != null) ShortcutFilter.Register(this);
             }
+        }
+
+        /// <summary>As in the bars it stands in for, the form's grids close their editor and post the row being edited
+        /// before a clicked item's handler runs (the bar takes no focus, so no grid is left).</summary>
+        internal void PostEdits(Control c)
+        {
+            if (c is DevExpress.XtraEditors.Container.EditorContainer e) e.PostEditBeforeClick();
+            if (c != null) foreach (Control k in c.Controls) PostEdits(k);
         }
 
         /// <summary>Runs the item whose shortcut is this key; true when one did.</summary>

@@ -471,7 +471,7 @@ namespace DevExpress.XtraEditors
         protected override Control CreateInnerControl()
         {
             var n = new SpinBox { Minimum = -1000000000000m, Maximum = 1000000000000m, DecimalPlaces = 0, TextAlign = HorizontalAlignment.Right };
-            n.ValueChanged += (s, e) => { if (!Updating) Push(n.Value); };
+            n.ValueChanged += (s, e) => { if (!Updating) { Fit(n.Value); Push(n.Value); } };
             n.TextChanged += (s, e) =>
             {
                 if (Updating) return;
@@ -483,7 +483,19 @@ namespace DevExpress.XtraEditors
         void Push(decimal d)
         {
             Syncing = true;
-            try { ChangeEditValue(d); } finally { Syncing = false; }
+            try { ChangeEditValue(Math.Max(Spin.Minimum, Math.Min(Spin.Maximum, d))); } finally { Syncing = false; }
+        }
+
+        // No mask or display format names the decimals (IsFloatValue's empty mask): a value shows the decimals it holds.
+        bool ownDecimals;
+
+        void Fit(decimal d)
+        {
+            int places = Math.Min(10, (decimal.GetBits(d)[3] >> 16) & 0xFF);
+            if (!ownDecimals || Spin.DecimalPlaces == places) return;
+            bool was = Updating;
+            Updating = true;
+            try { Spin.DecimalPlaces = places; } finally { Updating = was; }
         }
 
         /// <summary>Mono lays the text box under the up/down buttons, hiding right-aligned digits: it ends where they begin.</summary>
@@ -504,14 +516,15 @@ namespace DevExpress.XtraEditors
             Updating = true;
             try
             {
-                bool limited = p.MinValue != 0 || p.MaxValue != 0;
+                bool limited = p.MinValue != p.MaxValue;
                 n.Minimum = limited ? p.MinValue : -1000000000000m;
                 n.Maximum = limited && p.MaxValue >= p.MinValue ? p.MaxValue : 1000000000000m;
                 n.Increment = p.Increment;
                 int dp = p.Mask.DecimalPlaces;
                 if (dp < 0 && p.DisplayFormat.FormatType == FormatType.Numeric && p.DisplayFormat.FormatString.Length > 1
                     && int.TryParse(p.DisplayFormat.FormatString.Substring(1), out int f)) dp = f;
-                n.DecimalPlaces = dp >= 0 ? Math.Min(dp, 10) : 2;
+                ownDecimals = dp < 0;
+                n.DecimalPlaces = dp >= 0 ? Math.Min(dp, 10) : 0;
                 n.ThousandsSeparator = (p.Mask.EditMask ?? "").StartsWith("n", StringComparison.OrdinalIgnoreCase);
                 n.ReadOnly = p.ReadOnly;
                 if (p.Appearance.Options.UseTextOptions) n.TextAlign = p.Appearance.TextOptions.ToHorizontalAlignment();
@@ -526,6 +539,7 @@ namespace DevExpress.XtraEditors
             decimal d = 0;
             if (value != null && !(value is DBNull)) try { d = Convert.ToDecimal(value, CultureInfo.CurrentCulture); } catch (Exception) { }
             d = Math.Max(n.Minimum, Math.Min(n.Maximum, d));
+            Fit(d);
             if (n.Value != d) n.Value = d;
             n.Text = d.ToString((n.ThousandsSeparator ? "N" : "F") + n.DecimalPlaces, CultureInfo.CurrentCulture);
         }

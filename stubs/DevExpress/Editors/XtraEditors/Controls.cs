@@ -20,6 +20,31 @@ namespace DevExpress.XtraEditors
         public FormBorderEffect FormBorderEffect { get; set; }
         public ImageLayout BackgroundImageLayoutStore { get => BackgroundImageLayout; set => BackgroundImageLayout = value; }
         public Image BackgroundImageStore { get => BackgroundImage; set => BackgroundImage = value; }
+
+        // A dialog that closes gives the keyboard back to the control that had it, as Windows does (under Mono no
+        // window manager does, and the form below keeps a focus that no key reaches: its bar shortcuts went dead).
+        Control focusBefore;
+
+        protected override void OnLoad(EventArgs e)
+        {
+            if (Modal) foreach (Form f in Application.OpenForms) if (f != this) focusBefore = focusBefore ?? FocusedIn(f);
+            base.OnLoad(e);
+        }
+
+        protected override void OnFormClosed(FormClosedEventArgs e)
+        {
+            base.OnFormClosed(e);
+            var c = focusBefore;
+            focusBefore = null;
+            if (c != null && c.IsHandleCreated) c.BeginInvoke((Action)(() => { if (!c.IsDisposed && c.CanFocus) c.Focus(); }));
+        }
+
+        static Control FocusedIn(Control c)
+        {
+            if (c.Focused) return c;
+            foreach (Control k in c.Controls) { var f = FocusedIn(k); if (f != null) return f; }
+            return null;
+        }
     }
 
     public class XtraUserControl : UserControl
@@ -345,5 +370,16 @@ namespace DevExpress.XtraEditors
     public class FormatConditionRuleExpression : FormatConditionRuleBase
     {
         public string Expression { get; set; } = "";
+    }
+}
+
+namespace DevExpress.XtraEditors.Container
+{
+    /// <summary>A control that edits its data through in-place editors (the grid): a bar item's click ends its edit first.</summary>
+    public class EditorContainer : UserControl
+    {
+        /// <summary>Closes the open in-place editor and posts the row being edited.</summary>
+        protected virtual void PostEdit() { }
+        internal void PostEditBeforeClick() => PostEdit();
     }
 }

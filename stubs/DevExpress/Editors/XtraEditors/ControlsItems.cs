@@ -134,9 +134,10 @@ namespace DevExpress.XtraEditors.Controls
         public void AddRange(RadioGroupItem[] items) { foreach (var i in items) Add(i); }
         public int GetItemIndexByValue(object value)
         {
-            for (int i = 0; i < Count; i++) if (Equals(this[i].Value, value) || (this[i].Value != null && value != null && this[i].Value.ToString() == value.ToString())) return i;
+            for (int i = 0; i < Count; i++) if (HasValue(i, value)) return i;
             return -1;
         }
+        internal bool HasValue(int i, object value) => Equals(this[i].Value, value) || (this[i].Value != null && value != null && this[i].Value.ToString() == value.ToString());
         protected override void InsertItem(int index, RadioGroupItem item) { base.InsertItem(index, item); Changed?.Invoke(this, EventArgs.Empty); }
         protected override void RemoveItem(int index) { base.RemoveItem(index); Changed?.Invoke(this, EventArgs.Empty); }
         protected override void ClearItems() { base.ClearItems(); Changed?.Invoke(this, EventArgs.Empty); }

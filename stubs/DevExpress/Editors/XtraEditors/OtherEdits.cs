@@ -115,7 +115,7 @@ namespace DevExpress.XtraEditors
 
         protected override void ShowValue(object value)
         {
-            int idx = Properties.Items.GetItemIndexByValue(value);
+            int idx = SelectedIndex;
             for (int i = 0; i < buttons.Count; i++) buttons[i].Checked = i == idx;
         }
 
@@ -128,10 +128,25 @@ namespace DevExpress.XtraEditors
 
         public event EventHandler SelectedIndexChanged;
 
+        // The item picked last: items of one value (the designers' Nothing) are told apart by it, as the EditValue can't.
+        int picked = -1;
+
         public int SelectedIndex
         {
-            get => Properties.Items.GetItemIndexByValue(EditValue);
-            set => EditValue = value >= 0 && value < Properties.Items.Count ? Properties.Items[value].Value : null;
+            get => picked >= 0 && picked < Properties.Items.Count && Properties.Items.HasValue(picked, EditValue) ? picked : Properties.Items.GetItemIndexByValue(EditValue);
+            set
+            {
+                int old = SelectedIndex;
+                object was = EditValue;
+                picked = Math.Min(value, Properties.Items.Count - 1);
+                if (!ChangeEditValue(picked >= 0 ? Properties.Items[picked].Value : null)) picked = old;
+                else if (Equals(was, EditValue) && SelectedIndex != old && !IsInitializing)
+                {
+                    UpdateDisplay();
+                    SelectedIndexChanged?.Invoke(this, EventArgs.Empty);
+                    Properties.RaiseSelectedIndexChanged(this);
+                }
+            }
         }
     }
 

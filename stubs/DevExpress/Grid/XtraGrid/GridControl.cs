@@ -33,7 +33,7 @@ namespace DevExpress.XtraGrid
         public void AddRange(BaseView[] views) => base.AddRange(views);
     }
 
-    public class GridControl : UserControl, ISupportInitialize
+    public class GridControl : DevExpress.XtraEditors.Container.EditorContainer, ISupportInitialize
     {
         public const int InvalidRowHandle = int.MinValue;
         public const int NewItemRowHandle = int.MinValue + 1;
@@ -51,7 +51,7 @@ namespace DevExpress.XtraGrid
             Controls.Add(Display.Footer);
             Controls.Add(Display.EditorHost);
             Display.EditorHost.BringToFront();
-            Leave += (s, e) => (mainView as ColumnView)?.CommitRow();
+            Leave += (s, e) => PostEdit();
         }
 
         public GridControlNavigator EmbeddedNavigator { get; } = new GridControlNavigator();
@@ -106,6 +106,7 @@ namespace DevExpress.XtraGrid
             if (mainView == null) MainView = view;
         }
 
+        protected override void PostEdit() => (mainView as ColumnView)?.CommitRow();
         public void RefreshDataSource() => (mainView as ColumnView)?.RefreshData();
         public void BeginUpdate() => mainView?.BeginUpdate();
         public void EndUpdate() => mainView?.EndUpdate();
