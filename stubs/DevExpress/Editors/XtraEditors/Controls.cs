@@ -381,5 +381,9 @@ namespace DevExpress.XtraEditors.Container
         /// <summary>Closes the open in-place editor and posts the row being edited.</summary>
         protected virtual void PostEdit() { }
         internal void PostEditBeforeClick() => PostEdit();
+
+        /// <summary>Grows with its form's scaling, as in Windows: Mono only moves a container control inside a form that
+        /// scales, and its anchors then stretched it by what its neighbours should have grown.</summary>
+        protected override void ScaleControl(SizeF factor, BoundsSpecified specified) => base.ScaleControl(factor, specified | BoundsSpecified.Size);
     }
 }

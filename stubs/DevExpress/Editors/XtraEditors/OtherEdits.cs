@@ -108,9 +108,17 @@ namespace DevExpress.XtraEditors
             int itemH = Math.Max(20, buttons[0].Font.Height + 4), fit = Math.Max(1, area.Height / itemH);
             int cols = Properties.Columns > 0 ? Math.Min(Properties.Columns, n) : (n + fit - 1) / fit;
             int rows = (n + cols - 1) / cols;
-            int w = Math.Max(20, area.Width / cols), h = Math.Max(17, area.Height / rows);
+            int h = Math.Max(17, area.Height / rows);
+            // Each column is as wide as its longest caption and shares what is left: Mono's glyph takes more room than
+            // the one drawn by the editor it stands in for, and equal columns clipped the longer captions.
+            var need = new int[cols];
             for (int i = 0; i < n; i++)
-                buttons[i].SetBounds(1 + (i % cols) * w, (i / cols) * h + Math.Max(0, (h - itemH) / 2), w - 1, Math.Min(h, itemH));
+                need[i % cols] = Math.Max(need[i % cols], TextRenderer.MeasureText(buttons[i].Text, buttons[i].Font).Width + 20);
+            int share = (area.Width - need.Sum()) / cols, x = 1;
+            var left = new int[cols];
+            for (int j = 0; j < cols; j++) { left[j] = x; x += Math.Max(20, need[j] + share); }
+            for (int i = 0; i < n; i++)
+                buttons[i].SetBounds(left[i % cols], (i / cols) * h + Math.Max(0, (h - itemH) / 2), Math.Max(20, need[i % cols] + share) - 1, Math.Min(h, itemH));
         }
 
         protected override void ShowValue(object value)
