@@ -382,8 +382,15 @@ namespace DevExpress.XtraEditors.Container
         protected virtual void PostEdit() { }
         internal void PostEditBeforeClick() => PostEdit();
 
-        /// <summary>Grows with its form's scaling, as in Windows: Mono only moves a container control inside a form that
-        /// scales, and its anchors then stretched it by what its neighbours should have grown.</summary>
-        protected override void ScaleControl(SizeF factor, BoundsSpecified specified) => base.ScaleControl(factor, specified | BoundsSpecified.Size);
+        /// <summary>Grows with its form's scaling, as in Windows. Mono moves it and then sizes it by the factor of the
+        /// container control it lies in, which is none inside a split container: it kept its size, and its anchors then
+        /// stretched it by what its neighbours should have grown.</summary>
+        protected override void ScaleControl(SizeF factor, BoundsSpecified specified)
+        {
+            var c = Parent;
+            while (c != null && !(c is ContainerControl)) c = c.Parent;
+            if (specified == BoundsSpecified.Location && c is ContainerControl cc && cc.AutoScaleDimensions.IsEmpty) specified |= BoundsSpecified.Size;
+            base.ScaleControl(factor, specified);
+        }
     }
 }
