@@ -219,9 +219,12 @@ namespace DevExpress.XtraEditors
             {
                 if (Updating) return;
                 int i = c.SelectedIndex;
+                object v = i >= 0 && i < rows.Count ? RepositoryItemLookUpEditBase.GetField(rows[i], Properties.ValueMember) : null;
                 Syncing = true;
-                try { ChangeEditValue(i >= 0 && i < rows.Count ? RepositoryItemLookUpEditBase.GetField(rows[i], Properties.ValueMember) : null); }
+                try { ChangeEditValue(v); }
                 finally { Syncing = false; }
+                // a handler of the change that put another value (Toma de Inventario clears its zone) shows it
+                if (!RepositoryItemLookUpEditBase.SameKey(EditValue, v)) UpdateDisplay();
             };
             c.KeyDown += (s, e) =>
             {
