@@ -36,7 +36,15 @@ namespace DevExpress.XtraEditors
             base.OnFormClosed(e);
             var c = focusBefore;
             focusBefore = null;
-            if (c != null && c.IsHandleCreated) c.BeginInvoke((Action)(() => { if (!c.IsDisposed && c.CanFocus) c.Focus(); }));
+            if (c != null) GiveFocusBack(c);
+        }
+
+        /// <summary>Once the dialog's own message loop has ended (its owner is disabled until then).</summary>
+        void GiveFocusBack(Control c)
+        {
+            if (c.IsDisposed || !c.IsHandleCreated) return;
+            if (Modal) c.BeginInvoke((Action)(() => GiveFocusBack(c)));
+            else if (c.CanFocus) c.Focus();
         }
 
         static Control FocusedIn(Control c)

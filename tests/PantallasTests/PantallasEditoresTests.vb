@@ -1,0 +1,146 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DevExpress.XtraBars
+Imports Mantenimientos.Win
+
+''' <summary>Jobs of 006 screens that rest on the DevExpress stand-in's editors (issue 57): radio items of one value, a spin box of
+''' equal limits, a look-up picked in a grid's new-item row and saved from the bar, the keyboard after a dialog, a grid in a split,
+''' a zone that the count clears after each line.</summary>
+Public Class PantallasEditoresTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    Private Shared Sub Esperar(pantalla As Form)
+        Dim trabajo = DirectCast(Ctl(pantalla, "BackgroundWorker1"), System.ComponentModel.BackgroundWorker), limite = Now.AddSeconds(60)
+        Do While trabajo.IsBusy AndAlso Now < limite
+            Application.DoEvents()
+        Loop
+    End Sub
+
+    <Fact>
+    Public Sub ProductosVendidosConsultaElRangoDeHorasElegido()
+        Using pantalla As New ProductosVendidos
+            pantalla.Show()
+            Esperar(pantalla)
+            ' both items carry the value Nothing: the one clicked is the one chosen
+            Dim rango = DirectCast(Ctl(pantalla, "rgOpcion"), Control).Controls(0).Controls.OfType(Of RadioButton)().Single(Function(r) r.Text = "Por rango hora")
+            Assert.True(rango.Width >= TextRenderer.MeasureText(rango.Text, rango.Font).Width)   ' its caption in sight
+            rango.PerformClick()
+            Assert.True(DirectCast(Ctl(pantalla, "teHoraIni"), Control).Visible)
+            pantalla.Buscar()
+            Esperar(pantalla)
+            Assert.Equal(Format(Now.Hour - 1, "00"), CStr(pantalla.GetType().GetField("HoraIni", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnaSerieGrabaLosItemsQueMuestra()
+        Dim serie = 7000 + CInt(Now.Ticks Mod 2000)
+        Try
+            Using pantalla As New SerieDocumentoEdit
+                pantalla.Show()
+                Ctl(pantalla, "cboDocumentos").Codigo = "005"
+                Ctl(pantalla, "txtSerie").EditValue = serie
+                ' the designer gives Nº Items equal limits (1 and 1): the box is not limited
+                Dim items As DevExpress.XtraEditors.SpinEdit = Ctl(pantalla, "seItems")
+                items.Inner.Text = "15"
+                items.RefreshEditValue()
+                Assert.Equal("15", items.Inner.Text)
+                pantalla.Grabar()
+            End Using
+            Assert.Equal(15, CInt(Ejecutar("SELECT numero_items FROM documento_serie WHERE codigo_documento = '005' AND numero_serie = @s", "@s", serie)))
+        Finally
+            Ejecutar("DELETE FROM documento_serie WHERE codigo_documento = '005' AND numero_serie = @s", "@s", serie)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnaFaseSeGrabaConElResponsableElegidoEnLaFilaNueva()
+        Dim nombre = "FASE DX " & (Now.Ticks Mod 1000000000)
+        Dim id = CInt(Ejecutar("INSERT INTO fase_responsable (idfase, responsable) VALUES (0, @r) RETURNING idresponsable", "@r", "RESPONSABLE " & nombre))
+        Try
+            Using pantalla As New Man_fase_Edit
+                pantalla.Id_Registro = 0
+                pantalla.Show()
+                Ctl(pantalla, "txtDesc").EditValue = nombre
+                Ctl(pantalla, "TxtOrden").EditValue = 99
+                Ctl(pantalla, "ChProduccion").Checked = True
+                Dim grilla As Control = Ctl(pantalla, "GridControl1")
+                Dim responsables = grilla.Controls.OfType(Of DataGridView)().Single()
+                ' the user opens the look-up of the new-item row, picks the responsible and clicks Grabar with the list still open
+                responsables.CurrentCell = responsables.Rows(0).Cells(0)
+                responsables.BeginEdit(True)
+                Application.DoEvents()
+                grilla.Controls.OfType(Of Panel)().Single(Function(p) p.Visible).Controls.OfType(Of DevExpress.XtraEditors.LookUpEdit)().Single().EditValue = id
+                DirectCast(Ctl(pantalla, "btnGrabar"), BarItem).PerformClick()
+            End Using
+            Assert.Equal(nombre, Ejecutar("SELECT f.fase FROM fase_responsable r JOIN fase f ON f.idfase = r.idfase WHERE r.idresponsable = @r", "@r", id))
+        Finally
+            Ejecutar("DELETE FROM fase WHERE fase = @f", "@f", nombre)
+            Ejecutar("DELETE FROM fase_responsable WHERE idresponsable = @r", "@r", id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LaListaDeGruposTieneElTecladoAlCerrarseElGrupoEditado()
+        ConfigurationManager.AppSettings.Set("usuario_id", "ADMIN")   ' who may edit groups
+        General.TB_Acceso = Nothing
+        General.TB_Estados = TelviZo.BusinessLogic.Estado_BL.Listar_Todos()   ' as the program's start loads them
+        Dim cerrar As EventHandler = Sub(s, e)
+                                         For Each f In Application.OpenForms.OfType(Of Man_Erp_Grupo_Edit)().Where(Function(x) x.Visible).ToList()
+                                             f.Close()
+                                         Next
+                                     End Sub
+        Try
+            Using lista As New Man_Erp_Grupo
+                lista.Show()
+                Application.DoEvents()
+                Dim grupos = DirectCast(Ctl(lista, "GridControl1"), Control).Controls.OfType(Of DataGridView)().Single()
+                grupos.Focus()
+                AddHandler Application.Idle, cerrar
+                DirectCast(Ctl(lista, "btnEditar"), BarItem).PerformClick()   ' F2 opens the group; closing it hands the keys back to the list
+                RemoveHandler Application.Idle, cerrar
+                Application.DoEvents()
+                Assert.True(grupos.Focused)
+            End Using
+        Finally
+            RemoveHandler Application.Idle, cerrar
+            ConfigurationManager.AppSettings.Set("usuario_id", "VENTAS")
+            General.TB_Acceso = Nothing
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElPlanMuestraSusFasesJuntoAlDetalle()
+        Using pantalla As New PlanLista
+            pantalla.Show()
+            Application.DoEvents()
+            Assert.True(DirectCast(Ctl(pantalla, "gcFase"), Control).Right < DirectCast(Ctl(pantalla, "gcDetalle"), Control).Left)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaTomaDeInventarioMuestraLaZonaQueLimpiaTrasCadaLinea()
+        Dim zona = "ZONA DX " & (Now.Ticks Mod 1000000000)
+        Dim id = CInt(Ejecutar("INSERT INTO zona (zona) VALUES (@z) RETURNING idzona", "@z", zona))
+        Try
+            Using pantalla As New InventarioEdit
+                pantalla.Show()
+                Esperar(pantalla)
+                Ctl(pantalla, "busGeneral").Codigo = "1000100001"   ' scanned first: the count asks for the zone
+                Dim zonas As DevExpress.XtraEditors.LookUpEdit = Ctl(pantalla, "cboZona")
+                Dim lista = DirectCast(zonas.Inner, ComboBox)
+                lista.SelectedIndex = lista.Items.IndexOf(zona)
+                Dim lineas = DirectCast(DirectCast(Ctl(pantalla, "GridControl1"), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
+                Assert.Equal(id, CInt(lineas.Rows(0)("idzona")))
+                ' the line took the zone and the count cleared it for the next scan: the box shows no zone
+                Assert.Equal("", lista.Text)
+            End Using
+        Finally
+            Ejecutar("DELETE FROM zona WHERE idzona = @z", "@z", id)
+        End Try
+    End Sub
+
+End Class
