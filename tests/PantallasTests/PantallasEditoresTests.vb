@@ -59,7 +59,7 @@ Public Class PantallasEditoresTests
     <Fact>
     Public Sub UnaFaseSeGrabaConElResponsableElegidoEnLaFilaNueva()
         Dim nombre = "FASE DX " & (Now.Ticks Mod 1000000000)
-        Dim id = CInt(Ejecutar("INSERT INTO fase_responsable (idfase, responsable) VALUES (0, @r) RETURNING idresponsable", "@r", "RESPONSABLE " & nombre))
+        Dim id = CInt(Ejecutar("INSERT INTO fase_responsable (idfase, responsable) VALUES (-1, @r) RETURNING idresponsable", "@r", "RESPONSABLE " & nombre))
         Try
             Using pantalla As New Man_fase_Edit
                 pantalla.Id_Registro = 0
@@ -73,7 +73,8 @@ Public Class PantallasEditoresTests
                 responsables.CurrentCell = responsables.Rows(0).Cells(0)
                 responsables.BeginEdit(True)
                 Application.DoEvents()
-                grilla.Controls.OfType(Of Panel)().Single(Function(p) p.Visible).Controls.OfType(Of DevExpress.XtraEditors.LookUpEdit)().Single().EditValue = id
+                Dim lista = DirectCast(grilla.Controls.OfType(Of Panel)().Single(Function(p) p.Visible).Controls.OfType(Of DevExpress.XtraEditors.LookUpEdit)().Single().Inner, ComboBox)
+                lista.SelectedIndex = lista.Items.IndexOf("RESPONSABLE " & nombre)
                 DirectCast(Ctl(pantalla, "btnGrabar"), BarItem).PerformClick()
             End Using
             Assert.Equal(nombre, Ejecutar("SELECT f.fase FROM fase_responsable r JOIN fase f ON f.idfase = r.idfase WHERE r.idresponsable = @r", "@r", id))
@@ -88,25 +89,24 @@ Public Class PantallasEditoresTests
         ConfigurationManager.AppSettings.Set("usuario_id", "ADMIN")   ' who may edit groups
         General.TB_Acceso = Nothing
         General.TB_Estados = TelviZo.BusinessLogic.Estado_BL.Listar_Todos()   ' as the program's start loads them
-        Dim cerrar As EventHandler = Sub(s, e)
-                                         For Each f In Application.OpenForms.OfType(Of Man_Erp_Grupo_Edit)().Where(Function(x) x.Visible).ToList()
-                                             f.Close()
-                                         Next
-                                     End Sub
         Try
-            Using lista As New Man_Erp_Grupo
+            Using lista As New Man_Erp_Grupo, t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub(s, e)
+                                       For Each f In Application.OpenForms.OfType(Of Man_Erp_Grupo_Edit)().Where(Function(x) x.Visible).ToList()
+                                           f.Close()
+                                       Next
+                                   End Sub
                 lista.Show()
                 Application.DoEvents()
                 Dim grupos = DirectCast(Ctl(lista, "GridControl1"), Control).Controls.OfType(Of DataGridView)().Single()
                 grupos.Focus()
-                AddHandler Application.Idle, cerrar
+                t.Start()
                 DirectCast(Ctl(lista, "btnEditar"), BarItem).PerformClick()   ' F2 opens the group; closing it hands the keys back to the list
-                RemoveHandler Application.Idle, cerrar
+                t.Stop()
                 Application.DoEvents()
                 Assert.True(grupos.Focused)
             End Using
         Finally
-            RemoveHandler Application.Idle, cerrar
             ConfigurationManager.AppSettings.Set("usuario_id", "VENTAS")
             General.TB_Acceso = Nothing
         End Try
