@@ -2,7 +2,7 @@
 -- lines, cost-centre distributions, unit distributions and progress, the approval rules (aprobaciones: amount, currency,
 -- levels of users, groups of approvers with their accounts) and the approval trays each sent document gets
 -- (compras_bandeja: one route per sending, one row per approver and level).
--- Seed: the document types and states purchasing uses, one approval rule and group, one cost-distribution factor.
+-- Seed: the document types and states purchasing uses, one approval rule for orders and one for requests, their group, one cost-distribution factor.
 
 INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, flag_oc) VALUES
     ('013', 'ORDEN DE COMPRA', 'OC', 'S'), ('023', 'ORDEN DE SERVICIO', 'OS', 'S'), ('014', 'SOLICITUD DE COMPRA', 'SC', 'N')
@@ -112,6 +112,9 @@ INSERT INTO mb_demo.aprobaciones_tipo (idtipo_aprobacion, descripcion, peso) VAL
 INSERT INTO mb_demo.aprobaciones (idaprobacion, glosa, idgrupo_aprobacion, codigo_moneda, importe) VALUES (1, 'COMPRAS HASTA 10000', 1, '01', 10000) ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.grupo_aprobacion_usuario (idgrupo_aprobacion, codigo_usuario) VALUES (1, 'ADMIN') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.aprobaciones_detalle (idaprobacion, secuencia_aprobacion, nivel, idgrupo_aprobacion, requerido) VALUES (1, 1, 1, 1, 'S') ON CONFLICT DO NOTHING;
+-- The rule for purchase requests: a saved request is sent to its group's first user (the tray Bandeja Aprobación SC).
+INSERT INTO mb_demo.aprobaciones (idaprobacion, glosa, idgrupo_aprobacion, codigo_moneda, importe, flag_solicitud) VALUES (2, 'SOLICITUDES DE COMPRA', 1, '01', 0, 'S') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.aprobaciones_detalle (idaprobacion, secuencia_aprobacion, nivel, idgrupo_aprobacion, requerido) VALUES (2, 1, 1, 1, 'S') ON CONFLICT DO NOTHING;
 SELECT setval(pg_get_serial_sequence('mb_demo.compras_factor', 'idfactor'), GREATEST(10, (SELECT MAX(idfactor) FROM mb_demo.compras_factor)));
 SELECT setval(pg_get_serial_sequence('mb_demo.grupo_aprobacion', 'idgrupo_aprobacion'), GREATEST(10, (SELECT MAX(idgrupo_aprobacion) FROM mb_demo.grupo_aprobacion)));
 SELECT setval(pg_get_serial_sequence('mb_demo.aprobaciones_tipo', 'idtipo_aprobacion'), GREATEST(10, (SELECT MAX(idtipo_aprobacion) FROM mb_demo.aprobaciones_tipo)));

@@ -19,7 +19,22 @@ Public Module Arranque
         General.TB_Estados = Estado_BL.Listar_Todos()
         General.TB_Acceso = UsuarioBL.Listar_Accesos(ConfigurationManager.AppSettings("usuario_id"))
         AddHandler Application.ThreadException, AddressOf MostrarError
+        AddHandler Application.Idle, AddressOf Reactivar
         Application.Run(New Principal)
+        RemoveHandler Application.Idle, AddressOf Reactivar
+    End Sub
+
+    ''' <summary>
+    ''' Mono disables the other windows before it shows a modal dialog and enables them only when the dialog's loop ends,
+    ''' so a dialog that fails while it is shown (ShowDialog throws) leaves them disabled; .NET Framework enables them
+    ''' again in any case. Once no modal dialog is open, the windows are enabled again.
+    ''' </summary>
+    Public Sub Reactivar(sender As Object, e As EventArgs)
+        Dim ventanas = Application.OpenForms.Cast(Of Form)().ToList()
+        If ventanas.All(Function(f) f.Enabled) OrElse ventanas.Any(Function(f) f.Modal AndAlso f.Visible) Then Return
+        For Each ventana In ventanas.Where(Function(f) f.TopLevel)
+            ventana.Enabled = True
+        Next
     End Sub
 
     ''' <summary>

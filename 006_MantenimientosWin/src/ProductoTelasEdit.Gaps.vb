@@ -211,6 +211,9 @@ Partial Public Class ProductoTelasEdit
             Lista_Caracteristicas.Add(Caracteristica)
         End If
 
+        ' The fabric's name is an item of the characteristic NOMBRE TELA.
+        If Val(cboNombreTela.Codigo) <> 0 Then Lista_Caracteristicas.Add(New Producto_BE.CaracteristicasBE With {.Iditem = cboNombreTela.Codigo})
+
         For Each fila As DataRow In TBCaracteristicas.Rows
             Dim Caracteristica As New Producto_BE.CaracteristicasBE
             Caracteristica.Iditem = fila("iditem")

@@ -154,7 +154,7 @@ Partial Public Class ProductoTerminadoEdit
                     Exit Sub
                 End If
                 If Producto_BL.nuevoProductoTerminado(BE) Then
-                    AlertControl1.Show(Me, "Nuevo Registro", "Se grabo el nuevo Producto: " & txtPadre.EditValue, "Ok", My.Resources.ok)
+                    AlertControl1.Show(Me, "Nuevo Registro", "Se grabo el nuevo Producto: " & BE.Codigo_Producto, "Ok", My.Resources.ok)
                     Codigo_padre = txtPadre.Text
                     Me.Close()
                 Else

@@ -23,6 +23,7 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
         BE.Numero_Documento = CInt(txtNumero.EditValue)
         BE.Autorizacion = cbReferencia.EditValue
         BE.Codigo_punto_emision = idSucursal
+        BE.IdAlmacen = CInt(busAlmacen.Codigo)
 
         BE.Fecha_Documento = deFechaEmision.EditValue
 

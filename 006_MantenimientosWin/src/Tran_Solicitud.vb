@@ -227,7 +227,6 @@ Public Class Tran_Solicitud
                                         If Msg.Respuesta = True Then
                                             Dim update As String = GridView1.GetFocusedRowCellValue("documento")
                                             Dim MsgX As New Motivo_Referencia
-                                            MsgX.Dispose()
                                             MsgX.Titulo = "Comentario"
                                             MsgX.PWD = False
                                             MsgX.ShowDialog()
@@ -241,6 +240,7 @@ Public Class Tran_Solicitud
                                                     AlertControl1.Show(Me, "Error", "No se aprobo la Solicitud N°: " & update, "error", My.Resources.problema)
                                                 End If
                                             End If
+                                            MsgX.Dispose()
                                         End If
                                     End If
                                 Else

@@ -109,7 +109,8 @@ Public Class Compra_Solicitud_BL
     End Function
 
     ''' <summary>Inserts the request (next number; generated, 03, when no state is given) with its lines and distributions;
-    ''' lines without their own distributions take the rows of TBDist with their product. Returns the new id.</summary>
+    ''' lines without their own distributions take the rows of TBDist with their product, and sends it to the first approver
+    ''' of the rules for requests (the tray bandejaAprobacionSC), when there is one. Returns the new id.</summary>
     Public Shared Function Nuevo(ByVal BE As Compra_Solicitud_BE, ByVal TBDist As DataTable) As Integer
         Using l As New Datos.Lote()
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "CREACION")
@@ -119,6 +120,8 @@ Public Class Compra_Solicitud_BL
             BE.IdSolicitud = l.Insertar("INSERT INTO compras_solicitud_cabecera (numero_solicitud, " & Campos & ", idempresa, idauditoria) VALUES (@Numero_Solicitud, " &
                                         Valores() & ", @empresa, @IdAuditoria)", Datos.DeBE(BE, "@empresa", Datos.IdEmpresa()))
             GrabarDetalles(l, BE, TBDist)
+            Dim aprobador = New Aprobaciones_BL().traerUsuariosSolicitudes()
+            If aprobador.Rows.Count > 0 Then Enviar(l, BE.IdSolicitud, CStr(aprobador.Rows(0)(0)))
             l.Confirmar()
         End Using
         Return BE.IdSolicitud
@@ -185,13 +188,16 @@ Public Class Compra_Solicitud_BL
 
     ''' <summary>Sends the request to an approver (the request waits for them).</summary>
     Public Shared Sub envioAprobacion(ByVal IdSolicitud As Object, ByVal Codigo_Usuario As String)
-        Dim id = FilasCompras.Id(IdSolicitud)
         Using l As New Datos.Lote()
-            Dim b = l.Insertar("INSERT INTO compras_bandeja (codigo_documento, iddocumento, usuario_envio) VALUES ('014', @id, @u)", "@id", id, "@u", Datos.Usuario())
-            l.Ejecutar("INSERT INTO compras_bandeja_detalle (idbandeja, codigo_usuario, nivel, requerido) VALUES (@b, @u, 1, 'S')", "@b", b, "@u", Codigo_Usuario)
-            l.Ejecutar("UPDATE compras_solicitud_cabecera SET usuario_aprobador = @u, flag_enviado = 'S', flag_rechazado = 'N' WHERE idsolicitud = @id", "@u", Codigo_Usuario, "@id", id)
+            Enviar(l, FilasCompras.Id(IdSolicitud), Codigo_Usuario)
             l.Confirmar()
         End Using
+    End Sub
+
+    Private Shared Sub Enviar(ByVal l As Datos.Lote, ByVal id As Integer, ByVal Codigo_Usuario As String)
+        Dim b = l.Insertar("INSERT INTO compras_bandeja (codigo_documento, iddocumento, usuario_envio) VALUES ('014', @id, @u)", "@id", id, "@u", Datos.Usuario())
+        l.Ejecutar("INSERT INTO compras_bandeja_detalle (idbandeja, codigo_usuario, nivel, requerido) VALUES (@b, @u, 1, 'S')", "@b", b, "@u", Codigo_Usuario)
+        l.Ejecutar("UPDATE compras_solicitud_cabecera SET usuario_aprobador = @u, flag_enviado = 'S', flag_rechazado = 'N' WHERE idsolicitud = @id", "@u", Codigo_Usuario, "@id", id)
     End Sub
 
     ''' <summary>Requests sent to this user, not yet approved nor rejected.</summary>
@@ -202,14 +208,14 @@ Public Class Compra_Solicitud_BL
 
     ''' <summary>Approved (flag_aprobado S, state 25) with the approver's note.</summary>
     Public Shared Function Aprueba(ByVal IdSolicitud As Object, ByVal IdAuditoria As Object, ByVal Referencia As String) As Boolean
-        Return Estado(IdSolicitud, IdAuditoria, "APROBACION", "flag_aprobado = 'S', flag_rechazado = 'N', codigo_estado = '25', obs_aprobado = @ref, usuario_aprobador = COALESCE(usuario_aprobador, @u)",
-                      "UPDATE compras_solicitud_detalle SET codigo_estado = '25' WHERE idsolicitud = @id AND codigo_estado = '03'", "@ref", Referencia, "@u", Datos.Usuario())
+        If Not Estado(IdSolicitud, IdAuditoria, "APROBACION", "flag_aprobado = 'S', flag_rechazado = 'N', codigo_estado = '25', obs_aprobado = @ref, usuario_aprobador = COALESCE(usuario_aprobador, @u)",
+                      "UPDATE compras_solicitud_detalle SET codigo_estado = '25' WHERE idsolicitud = @id AND codigo_estado = '03'", "@ref", Referencia, "@u", Datos.Usuario()) Then Return False
+        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '25' WHERE codigo_documento = '014' AND iddocumento = @id AND codigo_estado = '03'", "@id", FilasCompras.Id(IdSolicitud))
+        Return True
     End Function
 
     Public Shared Function aprobarSC(ByVal IdSolicitud As Object, ByVal IdAuditoria As Object) As Boolean
-        If Not Aprueba(IdSolicitud, IdAuditoria, "APROBADO DESDE LA BANDEJA") Then Return False
-        Datos.Ejecutar("UPDATE compras_bandeja SET codigo_estado = '25' WHERE codigo_documento = '014' AND iddocumento = @id AND codigo_estado = '03'", "@id", FilasCompras.Id(IdSolicitud))
-        Return True
+        Return Aprueba(IdSolicitud, IdAuditoria, "APROBADO DESDE LA BANDEJA")
     End Function
 
     ''' <summary>Rejected by the approver: not approved, rejected with the reason, back to 03.</summary>

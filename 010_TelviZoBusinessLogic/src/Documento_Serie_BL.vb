@@ -5,10 +5,10 @@ Public Class Documento_Serie_BL
     Friend Const Columnas As String = "a.codigo_documento, a.numero_serie, a.serie, a.idsucursal, a.idempresa, a.numero_actual, a.numero_items, a.abreviado, " &
         "a.flag_predeterminado, a.tipo_impresion, a.idplantilla, a.cuenta_banco, a.codigo_banco, a.codigo_estado, a.idauditoria"
 
-    ''' <summary>Active series of the document (numero_serie, serie, numero_actual ...), preferred first; Filtro is
-    ''' given SQL over alias a; IdEmpresa 0 means any company.</summary>
+    ''' <summary>Active series of the document (numero_serie, serie, numero_actual ..., archivo: the layout of its print
+    ''' template), preferred first; Filtro is given SQL over alias a; IdEmpresa 0 means any company.</summary>
     Public Shared Function Lista_CB(ByVal Codigo_Documento As String, ByVal Filtro As String, ByVal IdEmpresa As Object) As DataTable
-        Return Datos.Tabla("SELECT " & Columnas & " FROM documento_serie a WHERE a.codigo_documento = @doc AND a.codigo_estado = '01' " &
+        Return Datos.Tabla("SELECT " & Columnas & ", (SELECT p.archivo FROM plantilla p WHERE p.idplantilla = a.idplantilla) AS archivo FROM documento_serie a WHERE a.codigo_documento = @doc AND a.codigo_estado = '01' " &
                            "AND (@e = 0 OR a.idempresa = @e)" & Datos.Filtro(Filtro) & " ORDER BY a.flag_predeterminado DESC, a.numero_serie",
                            "@doc", Codigo_Documento, "@e", CInt(Val(If(IdEmpresa, 0))))
     End Function

@@ -80,7 +80,7 @@ Public Class Documento_Transaccion_BL
     ''' (cuenta_vta) and no account of the line's own (cuenta), which posting the sales reads.</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal IdTransaccion As Object) As DataTable
         Return Datos.Tabla("SELECT a.idtransaccion, a.secuencia, a.codigo_producto, COALESCE(a.producto, p.producto) AS producto, p.codigo_unimed, a.cantidad, a.cantidad_regalo, " &
-                           "a.precio_unitario, a.porcentaje_descuento AS porc_descuento, a.importe_descuento AS descuento, a.importe_subtotal, a.importe_impuesto, a.importe_total, " &
+                           "a.precio_unitario, a.porcentaje_descuento AS porc_descuento, a.importe_descuento AS descuento, a.importe_subtotal, a.importe_subtotal AS importe_subtotal_item, a.importe_impuesto, a.importe_total, " &
                            "a.flag_inafecto, a.costo_unitario, a.idtransaccion_percepcion, r.documento, r.fecha_documento, a.porc_percepcion, a.importe_percepcion, " &
                            "(SELECT lc.cuenta_vta FROM linea_contable_cuenta lc JOIN cabecera_documento h ON h.idtransaccion = a.idtransaccion WHERE lc.tipo_producto = p.tipo_producto " &
                            "AND lc.idplancontable = (SELECT MAX(pc.idplancontable) FROM plan_contable pc WHERE pc.anio = EXTRACT(YEAR FROM h.fecha_documento))) AS cuenta_vta, " &

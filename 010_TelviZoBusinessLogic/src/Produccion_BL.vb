@@ -6,12 +6,11 @@ Public Class Produccion_BL
     Private Const Lista As String = "SELECT o.idot, o.idot AS ""IDOT"", o.codigo_produccion AS ""CODIGO_PRODUCCION"", o.fecha_inicio AS ""FECHA_INICIO"", o.codigo_estado AS ""CODIGO_ESTADO"", " &
         "e.estado AS ""ESTADO"", f.fase AS ""FASE"", r.responsable AS ""RESPONSABLE"", o.usuario_creacion AS ""USUARIO_CREACION"", o.fecha_inicio_fase, " &
         "CAST(CURRENT_DATE - CAST(o.fecha_inicio_fase AS date) AS int) AS ""DIAS_FASE"", m.marca, p.persona AS taller, CAST(NULL AS varchar(150)) AS auditor, " &
-        "CAST(o.codigo_produccion AS varchar(20)) AS codigo, d.codigo_producto, pr.producto, d.produccion FROM orden_produccion o " &
-        "LEFT JOIN orden_produccion_detalle d ON d.idot = o.idot LEFT JOIN producto pr ON pr.codigo_producto = d.codigo_producto LEFT JOIN fase f ON f.idfase = o.idfase " &
+        "CAST(o.codigo_produccion AS varchar(20)) AS codigo FROM orden_produccion o LEFT JOIN fase f ON f.idfase = o.idfase " &
         "LEFT JOIN fase_responsable r ON r.idresponsable = o.idresponsable LEFT JOIN marca m ON m.codigo_marca = o.codigo_marca LEFT JOIN persona p ON p.idpersona = o.idpersona " &
         "LEFT JOIN estado e ON e.codigo_estado = o.codigo_estado WHERE CAST(o.fecha_inicio AS date) BETWEEN CAST(@fi AS date) AND CAST(@ff AS date)"
 
-    ''' <summary>Orders of the dates, one row per product, with their current phase.</summary>
+    ''' <summary>Orders of the dates, one row each, with their current phase (their products: traerDetallePorID).</summary>
     Public Function traerTodos(ByVal FechaInicio As Object, ByVal FechaFin As Object) As DataTable
         Return Datos.Tabla(Lista & " AND o.codigo_estado <> '05' ORDER BY o.idot DESC", "@fi", CDate(FechaInicio), "@ff", CDate(FechaFin))
     End Function

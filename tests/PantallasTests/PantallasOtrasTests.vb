@@ -1,3 +1,4 @@
+Imports System.Windows.Forms
 Imports Mantenimientos.Win
 
 ''' <summary>Screens of other credentials (issue 52): the product editors that Man_Producto's NuevoProducto opens for
@@ -29,6 +30,7 @@ Public Class PantallasOtrasTests
     <Fact>
     Public Sub ProductoTelasEditGrabaLaTelaConSusColores()
         Dim cod As String = Nothing
+        Dim tela = CInt(Ejecutar("INSERT INTO caracteristica_item (idcaracteristica, item, abreviado) VALUES (2801, 'JERSEY', 'JER') RETURNING iditem"))
         Try
             Using pantalla As New ProductoTelasEdit
                 pantalla.Id_Registro = ""
@@ -40,6 +42,7 @@ Public Class PantallasOtrasTests
                 Ctl(pantalla, "cbMarca").EditValue = 1
                 Ctl(pantalla, "cboTemporada").Codigo = "8"
                 Ctl(pantalla, "cboCaracteristicasColorTelas").Codigo = "2802"
+                Ctl(pantalla, "cboNombreTela").Codigo = CStr(tela)
                 Dim colores As DataTable = Ctl(pantalla, "GridControl1").DataSource
                 colores.Select("item = 'BLANCO'")(0)("ok") = True
                 colores.Select("item = 'NEGRO'")(0)("ok") = True
@@ -49,7 +52,10 @@ Public Class PantallasOtrasTests
             End Using
             Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM producto WHERE codigo_padre = @c AND codigo_producto <> @c", "@c", cod)))
             Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM producto_caracteristica x JOIN producto p ON p.codigo_producto = x.codigo_producto WHERE p.codigo_padre = @c AND x.iditem = 280202", "@c", cod)))
+            ' Its Nombre Tela (issue 62 item 5).
+            Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM producto_caracteristica WHERE codigo_producto = @c AND iditem = @t", "@c", cod, "@t", tela)))
         Finally
+            Ejecutar("DELETE FROM caracteristica_item WHERE iditem = @t", "@t", tela)
             Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto IN (SELECT codigo_producto FROM producto WHERE codigo_padre = @c OR codigo_producto = @c)", "@c", If(cod, ""))
             Ejecutar("DELETE FROM producto WHERE codigo_padre = @c OR codigo_producto = @c", "@c", If(cod, ""))
         End Try
@@ -73,6 +79,9 @@ Public Class PantallasOtrasTests
                 cod = Ctl(pantalla, "txtPadre").EditValue & Ctl(pantalla, "txtSecuencia").EditValue
                 Ctl(pantalla, "btnGrabar").PerformClick()
             End Using
+            ' Its message names the code it saved (issue 62 item 5).
+            Assert.Contains(Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = "Nuevo Registro").SelectMany(Function(f) f.Controls.OfType(Of Label)()),
+                            Function(l) l.Text = "Se grabo el nuevo Producto: " & cod)
             Assert.Equal(1405, CInt(Ejecutar("SELECT iditem FROM producto_caracteristica WHERE codigo_producto = @c AND idcaracteristica = 30", "@c", cod)))
         Finally
             Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", "@c", If(cod, ""))
@@ -105,6 +114,66 @@ Public Class PantallasOtrasTests
             pantalla.Grabar_Venta()
         End Using
         Assert.Equal("001", Ejecutar("SELECT MAX(c.codigo_documento) FROM detalle_documento d JOIN cabecera_documento c ON c.idtransaccion = d.idtransaccion WHERE d.idpedido = @p", "@p", ped.IDPEDIDO))
+    End Sub
+
+    ''' <summary>Ecuador's Reg. Doc. Ventas (Tran_Documento_Venta_Ecuador_Edit, credential mantenimientos_Ecuador): a sale saved on
+    ''' a warehouse reopens on it, and Imprimir previews its line through the template of the document's series (issue 62 item 3).</summary>
+    <Fact>
+    Public Sub VentaDeEcuadorReabreEnSuAlmacenYSeImprime()
+        Dim layout = IO.Path.GetTempFileName()
+        Call New Reportes.Win.RptDocumentoVenta().SaveLayout(layout)
+        Dim plantilla = CInt(Ejecutar("INSERT INTO plantilla (idtipo, plantilla, archivo) VALUES (1, 'FACTURA E62', @a) RETURNING idplantilla", "@a", IO.File.ReadAllText(layout)))
+        Ejecutar("INSERT INTO documento (codigo_documento, documento, abreviado, flag_venta) VALUES ('E62', 'FACTURA E62', 'E62', 'S')")
+        Ejecutar("INSERT INTO documento_serie (codigo_documento, numero_serie, idsucursal, idempresa, idplantilla) VALUES ('E62', 1, 1, 1, @p)", "@p", plantilla)
+        Ejecutar("INSERT INTO sri_autorizacion (idempresa, codigo_documento, numero_serie, autorizacion, fecha_inicio, fecha_caducidad, numero_inicial, numero_final) " &
+                 "VALUES (1, 'E62', 1, 'AUT-E62', @i, @f, 1, 999)", "@i", Today.AddDays(-1), "@f", Today.AddDays(1))
+        Dim id = 0
+        Try
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub(s, e)
+                                       For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                           f.Aceptar(True)
+                                       Next
+                                   End Sub
+                t.Start()
+                Using pantalla As New Tran_Documento_Venta_Ecuador_Edit
+                    pantalla.Id_Registro = 0
+                    pantalla.Show()
+                    Ctl(pantalla, "busDocumento").Codigo = "E62"
+                    Ctl(pantalla, "cbReferencia").EditValue = "AUT-E62"
+                    Ctl(pantalla, "busCliente").Codigo = "15"
+                    Ctl(pantalla, "busAlmacen").Codigo = "1"
+                    Ctl(pantalla, "cboVendedor").Codigo = "1"
+                    Ctl(pantalla, "txtNumero").EditValue = 62
+                    Dim lineas = DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable)
+                    Dim linea = lineas.NewRow()
+                    linea("secuencia") = 1 : linea("tipo") = "PRODUCTO" : linea("codigo") = "1000100001" : linea("codigo_producto") = "1000100001"
+                    linea("descripcion") = "JEAN CLASICO AZUL 30" : linea("cuenta") = "" : linea("partida") = "" : linea("codigo_concepto") = 0 : linea("codigo_unimed") = "01"
+                    linea("flag_inafecto") = "N" : linea("cantidad") = 2 : linea("precio_unitario") = 50 : linea("porc_descuento") = 0 : linea("descuento") = 0
+                    linea("importe_subtotal") = 100 : linea("importe_impuesto") = 12 : linea("importe_total") = 112
+                    lineas.Rows.Add(linea)
+                    pantalla.Grabar()
+                    id = pantalla.Id_Registro
+                End Using
+            End Using
+            Assert.True(id > 0)
+            Using pantalla As New Tran_Documento_Venta_Ecuador_Edit
+                pantalla.Id_Registro = id
+                pantalla.Show()
+                Assert.Equal("1", CStr(Ctl(pantalla, "busAlmacen").Codigo))
+                pantalla.Imprimir()
+                Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Text = "Documento de venta")
+                Assert.Contains("1000100001", vista.Controls.OfType(Of TextBox).Single().Text)
+                vista.Close()
+            End Using
+        Finally
+            Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @i", "@i", id)
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @i", "@i", id)
+            Ejecutar("DELETE FROM sri_autorizacion WHERE codigo_documento = 'E62'")
+            Ejecutar("DELETE FROM documento_serie WHERE codigo_documento = 'E62'")
+            Ejecutar("DELETE FROM documento WHERE codigo_documento = 'E62'")
+            Ejecutar("DELETE FROM plantilla WHERE idplantilla = @p", "@p", plantilla)
+        End Try
     End Sub
 
 End Class

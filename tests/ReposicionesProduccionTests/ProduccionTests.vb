@@ -45,4 +45,15 @@ Public Class ProduccionTests
         Assert.Null(OrdenDesarrollo_BL.Validar_Codigo_Idod(BE.codigo))
     End Sub
 
+    ''' <summary>Orden de Producción (ProductosProceso) lists an order of two products once (issue 62 item 4).</summary>
+    <Fact>
+    Public Sub Orden_de_dos_productos_se_lista_una_vez()
+        Dim BL As New Produccion_BL
+        Dim BE As New Produccion_BE With {.FECHA_INICIO = Today, .FECHA_CIERRE = Today.AddDays(20), .GLOSA = "LOTE DOBLE", .CODIGO_ESTADO = "01",
+            .DETALLES = New List(Of Produccion_BE.DetalleBE) From {New Produccion_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .PRODUCCION = 10},
+                                                                  New Produccion_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100002", .PRODUCCION = 20}}}
+        Assert.True(BL.nuevo(BE))
+        Assert.Single(BL.traerTodos(Today, Today).Select("IDOT = " & BE.IDOT))
+    End Sub
+
 End Class

@@ -151,4 +151,26 @@ Public Class MenuPrincipalTests
                                                    Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) c.GetValue(aviso)))
     End Function
 
+    ''' <summary>A dialog that fails while it is being shown (here a disposed one: Mono has disabled the other windows and
+    ''' enables them only when the dialog's loop ends) leaves the main window enabled once the program is idle (issue 62 item 1).</summary>
+    <Fact>
+    Public Sub UnDialogoQueFallaAlMostrarseNoDejaLaVentanaDesactivada()
+        Using principal As New Principal
+            principal.Show()
+            ' On a thread of its own: Mono leaves the message loop of the thread whose dialog failed broken.
+            Dim hilo As New Threading.Thread(Sub()
+                                                 Dim dialogo As New Form
+                                                 dialogo.Dispose()
+                                                 Assert.Throws(Of ObjectDisposedException)(Sub() dialogo.ShowDialog())
+                                             End Sub)
+            hilo.SetApartmentState(Threading.ApartmentState.STA)
+            hilo.Start()
+            hilo.Join()
+            Assert.False(principal.Enabled)
+            ' What Application.Idle, to which Main joins it, calls.
+            Arranque.Reactivar(Nothing, EventArgs.Empty)
+            Assert.True(principal.Enabled)
+        End Using
+    End Sub
+
 End Class
