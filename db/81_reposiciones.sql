@@ -71,7 +71,19 @@ INSERT INTO mb_demo.reposicion_tipo (idtipo, tipo) VALUES (1, 'REPOSICION CD A T
 INSERT INTO mb_demo.reposicion_rol_pedido (periodo, semana, fecha, dia_lunes, dia_jueves)
   SELECT y, w, make_date(y, 1, 1) + (w * 7), -3, -4 FROM generate_series(2025, 2028) y, generate_series(0, 54) w
   WHERE NOT EXISTS (SELECT 1 FROM mb_demo.reposicion_rol_pedido);
-INSERT INTO mb_demo.reposicion_local (idlocal, codigo, local, abreviado, idalmacen, idempresa, idsucursal, flag_corner, prioridad, curva_minima, curva_maxima, flag_lunes, flag_jueves)
-  VALUES (1, '999', 'CENTRO DE DISTRIBUCION', 'CD', 1, 1, 1, 'N', 0, 0, 0, 'N', 'N'),
-         (2, '001', 'TIENDA PRINCIPAL', 'T001', 2, 1, 1, 'N', 1, 2, 6, 'S', 'S') ON CONFLICT DO NOTHING;
+-- The distribution centre is the origin (flag_cd) that the fabric and supplies requirement (Tran_Requerimiento_Kardex_Edit_TRF) offers; no screen sets it.
+INSERT INTO mb_demo.reposicion_local (idlocal, codigo, local, abreviado, idalmacen, idempresa, idsucursal, flag_corner, flag_cd, prioridad, curva_minima, curva_maxima, flag_lunes, flag_jueves)
+  VALUES (1, '999', 'CENTRO DE DISTRIBUCION', 'CD', 1, 1, 1, 'N', 'S', 0, 0, 0, 'N', 'N'),
+         (2, '001', 'TIENDA PRINCIPAL', 'T001', 2, 1, 1, 'N', 'N', 1, 2, 6, 'S', 'S') ON CONFLICT DO NOTHING;
 SELECT setval(pg_get_serial_sequence('mb_demo.reposicion_local', 'idlocal'), 10);
+-- The distribution centre's warehouses of fabrics (510) and supplies (511) that the fabric and supplies requirement
+-- (Tran_Requerimiento_Kardex_Edit_TRF) names by id as the origin of a local other than the code's own CD (31).
+INSERT INTO mb_demo.almacen (idalmacen, almacen, abreviado, codigo_almacen, idempresa, idsucursal, flag_cd, flag_tela, flag_suministro) VALUES
+    (510, 'ALMACEN CD TELAS', 'CD-TEL', '510', 1, 1, 'S', 'S', 'N'), (511, 'ALMACEN CD SUMINISTROS', 'CD-SUM', '511', 1, 1, 'S', 'N', 'S') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.almacen_empresa (idalmacen, idempresa) SELECT a.idalmacen, 1 FROM mb_demo.almacen a WHERE a.idalmacen IN (510, 511)
+    AND NOT EXISTS (SELECT 1 FROM mb_demo.almacen_empresa x WHERE x.idalmacen = a.idalmacen);
+INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT a.idalmacen, m.idmovimiento FROM mb_demo.almacen a, mb_demo.almacen_movimiento m
+    WHERE a.idalmacen IN (510, 511) AND NOT EXISTS (SELECT 1 FROM mb_demo.almacen_movimiento_almacen x WHERE x.idalmacen = a.idalmacen);
+INSERT INTO mb_demo.almacen_privilegio (idalmacen, codigo_usuario, idmovimiento, flag_r, flag_w, flag_d) SELECT a.idalmacen, 'ADMIN', m.idmovimiento, 'S', 'S', 'S'
+    FROM mb_demo.almacen a, mb_demo.almacen_movimiento m WHERE a.idalmacen IN (510, 511)
+    AND NOT EXISTS (SELECT 1 FROM mb_demo.almacen_privilegio x WHERE x.idalmacen = a.idalmacen);

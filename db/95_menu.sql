@@ -219,7 +219,7 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (217, 'RPL', 171, 'RPL', 46, 28),
 (218, 'Saldo Final vs Saldo Inicial', 171, 'SaldoFinalVsSaldoInicial', 47, 28),
 (219, 'Saldos Iniciales', 171, 'AperturarSaldosIniciales', 48, 28),
-(220, 'Saldos Iniciales', 171, 'SaldosInicialesEdit', 49, 28),
+(220, 'Saldo Inicial del Producto', 171, 'SaldosInicialesEdit', 49, 28),
 (221, 'Separaciones', 171, 'Separaciones', 50, 28),
 (224, 'Tipo Despacho', 171, 'TipoDespacho', 53, 28),
 (225, 'Tipo Doc.', 171, 'Man_Tipo_Identidad_Edit', 54, 28),
@@ -441,4 +441,8 @@ ON CONFLICT (idbusqueda) DO NOTHING;
 -- 9504: the cost centres whose accounting destination is set (Man_Centro_Costo_Contable_Edit).
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
 (9504, 'id_registro', 'descripcion', 'Centros de costo', 'SELECT d.idcc, d.centro_costo AS id_registro, d.descripcion FROM centro_costo_detalle d WHERE d.codigo_estado = ''01''')
+ON CONFLICT (idbusqueda) DO NOTHING;
+-- 9505: the products' opening balances by year and warehouse (SaldosInicialesEdit; the product comes last: setting it loads the screen).
+INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
+(9505, 'codigo_producto', 'producto', 'Saldos Iniciales', 'SELECT s.anio, s.codigo_almacen, al.almacen, p.producto, s.cantidad, s.codigo_producto FROM saldos_iniciales s LEFT JOIN almacen al ON CAST(al.idalmacen AS varchar(20)) = s.codigo_almacen LEFT JOIN producto p ON p.codigo_producto = s.codigo_producto')
 ON CONFLICT (idbusqueda) DO NOTHING;

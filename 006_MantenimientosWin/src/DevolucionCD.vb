@@ -160,13 +160,15 @@ Public Class DevolucionCD
 
                     BE.Fecha = Now
                     BE.IdAlmacen = gvPrincipal.GetFocusedRowCellValue("idalmacen_origen")
-                    ' Type 5 uses movement 39 and type 6 uses movement 40. Any other type keeps
-                    ' whatever BEMovimiento already held.
+                    ' Type 5 uses movement 39 and type 6 uses movement 40. Any other type leaves
+                    ' by the warehouse transfer's exit (the first exit movement flagged as a transfer).
                     Select Case gvPrincipal.GetFocusedRowCellValue("idtipo")
                         Case 5
                             BEMovimiento = Almacen_Movimiento_BL.Obtener(39)
                         Case 6
                             BEMovimiento = Almacen_Movimiento_BL.Obtener(40)
+                        Case Else
+                            BEMovimiento = Almacen_Movimiento_BL.Obtener(Almacen_Movimiento_BL.buscaMovimento("flag_transferencia", "S", "S"))
                     End Select
 
                     ' This must run after BEMovimiento is set, because it copies IdMovimiento from

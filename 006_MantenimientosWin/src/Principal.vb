@@ -115,6 +115,13 @@ Public Class Principal
         Select Case pantalla.GetType().Name
             Case "TipoCambioEdit"
                 pantalla.Nuevo = True
+            Case "ReposicionesTipoEdit"
+                pantalla.flag_nuevo = True
+            Case "SaldosInicialesEdit"
+                ' A new balance (an empty product) unless one of the saved ones is chosen; its year and warehouse are set before the product.
+                pantalla.Anio = Now.Year
+                pantalla.Codigo_Producto = ""
+                Return Elegir(pantalla, Busqueda.SaldosIniciales, True)
             Case "Usuario_Edit"
                 pantalla.IDRegistro = Nothing
             Case "Man_Producto"
@@ -157,6 +164,7 @@ Public Class Principal
         DocumentosPorCobrar = 9502
         Ventas = 9503
         CentrosCosto = 9504
+        SaldosIniciales = 9505
     End Enum
 
     ''' <summary>

@@ -693,7 +693,7 @@ Partial Class SaldosInicialesEdit
         Me.MinimizeBox = False
         Me.Name = "SaldosInicialesEdit"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Saldos Iniciales"
+        Me.Text = "Saldo Inicial del Producto"
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BarAndDockingController1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RepositoryItemRichTextEdit1, System.ComponentModel.ISupportInitialize).EndInit()

@@ -136,14 +136,15 @@ Public Class TransferenciasTiendas
                     BE.Fecha = Now
                     BE.IdAlmacen = CInt(gvPrincipal.GetFocusedRowCellValue("idalmacen_origen"))
 
-                    ' Only idtipo 5 and 6 choose a movement. Any other value keeps whatever
-                    ' BEMovimiento already holds, which is the instance created with the form
-                    ' unless an earlier call replaced it.
+                    ' idtipo 5 and 6 have their own movements; the other transfers leave by the
+                    ' warehouse transfer's exit (the first exit movement flagged as a transfer).
                     Select Case gvPrincipal.GetFocusedRowCellValue("idtipo")
                         Case 5
                             BEMovimiento = Almacen_Movimiento_BL.Obtener(39)
                         Case 6
                             BEMovimiento = Almacen_Movimiento_BL.Obtener(40)
+                        Case Else
+                            BEMovimiento = Almacen_Movimiento_BL.Obtener(Almacen_Movimiento_BL.buscaMovimento("flag_transferencia", "S", "S"))
                     End Select
 
                     ' This call must come after BEMovimiento is chosen, because the header copies

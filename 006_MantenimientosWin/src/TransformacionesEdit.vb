@@ -381,8 +381,8 @@ Public Class TransformacionesEdit
     ''' <summary>
     ''' Builds BEKardex for one direction ("E" uses TBIngreso, "S" uses TBSalida) and one document
     ''' code. It returns False when the header dialog is not confirmed, but the detail lines are
-    ''' still built. "005" keeps the series and carrier from the dialog; "007" and "008" always
-    ''' store series 0.
+    ''' still built. "005" keeps the series and carrier from the dialog; "007" and "008" keep its
+    ''' series.
     ''' </summary>
     Public Function generaParte(entrada_salida As String, codigo_documento As String) As Boolean
         Dim bool As Boolean = True
@@ -420,7 +420,7 @@ Public Class TransformacionesEdit
             If dv.Tag = 1 Then
                 BEKardex.Numero_Documento = dv.Numero_documemto
                 BEKardex.IdPersona = dv.Idpersona
-                BEKardex.Numero_Serie = 0
+                BEKardex.Numero_Serie = dv.Numero_serie
                 BEKardex.IdMovimiento = dv.Idmovimiento
             Else
                 bool = False
@@ -436,7 +436,7 @@ Public Class TransformacionesEdit
             If dv.Tag = 1 Then
                 BEKardex.Numero_Documento = dv.Numero_documemto
                 BEKardex.IdPersona = dv.Idpersona
-                BEKardex.Numero_Serie = 0
+                BEKardex.Numero_Serie = dv.Numero_serie
                 BEKardex.IdMovimiento = dv.Idmovimiento
             Else
                 bool = False
@@ -473,60 +473,58 @@ Public Class TransformacionesEdit
             Else
                 d.Valor_manual = "N"
             End If
-            ' Costs are computed only for entries. Exit lines leave the cost fields unset here.
-            If entrada_salida = "E" Then
-                ' The constant always selects the "01" branch.
-                Select Case "01" 'tipo de empresa
-                    Case "01" '01 | Comercial
-                        If entrada_salida = "E" Then
-                            Dim TM As Decimal = 0
-                            Dim costo As Decimal = 0
-                            Dim TC As Decimal = 0
-                            Dim c As Integer = 0
-                            Dim ic As Integer = 0
-                            Dim prom As Decimal = 0
-                            Dim prom2 As Decimal = 0
-                            ' ic is an Integer, so each quantity is rounded to a whole number as
-                            ' it is added.
-                            For Each rowi As DataRow In TBIngreso.Rows
-                                ic = ic + IIf(IsDBNull(rowi.Item("cantidad")) = True, 0, rowi.Item("cantidad"))
-                            Next
-                            For Each rows As DataRow In TBServicios.Rows
-                                TM = TM + rows.Item("importe_total")
-                            Next
-                            For Each rows As DataRow In TBSalida.Rows
-                                TC = TC + IIf(IsDBNull(rows.Item("importe_total")) = True, 0, rows.Item("importe_total"))
-                            Next
-                            Dim array1() As DataRow = TBIngreso.Select("codigo_producto='" & row.Item("codigo_producto") & "'")
-                            For Each rows As DataRow In array1
-                                costo = costo + rows.Item("cantidad")
-                                prom2 = rows.Item("costo") / rows.Item("cantidad")
-                            Next
-                            ' Unit cost for each produced line is the service total spread over
-                            ' all produced quantity, plus the line's own costo/cantidad. Example:
-                            ' services 100 and produced quantities 30+20 give prom 2; a row with
-                            ' costo 30 and cantidad 10 gives prom2 3; unit 5, so Costo_Movimiento
-                            ' is 5 × 10 = 50. When ic is 0, the Decimal division throws, and the
-                            ' caller's handler shows it.
-                            prom = TM / ic
-                            d.Costo_Movimiento = (prom + prom2) * costo
-                            ' Same cost divided by the exchange rate, e.g. 50 / 3.5 ≈ 14.29.
-                            d.Costo_MovimientoD = ((prom + prom2) * costo) / txtTipoCambio.EditValue
-                            d.Precio_Unitario = prom + prom2
-                        Else
-                            d.Costo_Movimiento = row.Item("importe_total")
-                            d.Costo_MovimientoD = row.Item("importe_total") / txtTipoCambio.EditValue
-                            d.Precio_Unitario = row.Item("costo")
-                        End If
-                    Case "02"  '02 | Juridica
-                        If entrada_salida = "E" Then
-                        Else
-                            d.Costo_Movimiento = row.Item("importe_total") * txtTipoCambio.EditValue
-                            d.Costo_MovimientoD = row.Item("importe_total")
-                            d.Precio_Unitario = row.Item("costo")
-                        End If
-                End Select
-            End If
+            ' Entries are valued with the services spread over them; exits at their consumed cost.
+            ' The constant always selects the "01" branch.
+            Select Case "01" 'tipo de empresa
+                Case "01" '01 | Comercial
+                    If entrada_salida = "E" Then
+                        Dim TM As Decimal = 0
+                        Dim costo As Decimal = 0
+                        Dim TC As Decimal = 0
+                        Dim c As Integer = 0
+                        Dim ic As Integer = 0
+                        Dim prom As Decimal = 0
+                        Dim prom2 As Decimal = 0
+                        ' ic is an Integer, so each quantity is rounded to a whole number as
+                        ' it is added.
+                        For Each rowi As DataRow In TBIngreso.Rows
+                            ic = ic + IIf(IsDBNull(rowi.Item("cantidad")) = True, 0, rowi.Item("cantidad"))
+                        Next
+                        For Each rows As DataRow In TBServicios.Rows
+                            TM = TM + rows.Item("importe_total")
+                        Next
+                        For Each rows As DataRow In TBSalida.Rows
+                            TC = TC + IIf(IsDBNull(rows.Item("importe_total")) = True, 0, rows.Item("importe_total"))
+                        Next
+                        Dim array1() As DataRow = TBIngreso.Select("codigo_producto='" & row.Item("codigo_producto") & "'")
+                        For Each rows As DataRow In array1
+                            costo = costo + rows.Item("cantidad")
+                            prom2 = rows.Item("costo") / rows.Item("cantidad")
+                        Next
+                        ' Unit cost for each produced line is the service total spread over
+                        ' all produced quantity, plus the line's own costo/cantidad. Example:
+                        ' services 100 and produced quantities 30+20 give prom 2; a row with
+                        ' costo 30 and cantidad 10 gives prom2 3; unit 5, so Costo_Movimiento
+                        ' is 5 × 10 = 50. When ic is 0, the Decimal division throws, and the
+                        ' caller's handler shows it.
+                        prom = TM / ic
+                        d.Costo_Movimiento = (prom + prom2) * costo
+                        ' Same cost divided by the exchange rate, e.g. 50 / 3.5 ≈ 14.29.
+                        d.Costo_MovimientoD = ((prom + prom2) * costo) / txtTipoCambio.EditValue
+                        d.Precio_Unitario = prom + prom2
+                    Else
+                        d.Costo_Movimiento = row.Item("importe_total")
+                        d.Costo_MovimientoD = row.Item("importe_total") / txtTipoCambio.EditValue
+                        d.Precio_Unitario = row.Item("costo")
+                    End If
+                Case "02"  '02 | Juridica
+                    If entrada_salida = "E" Then
+                    Else
+                        d.Costo_Movimiento = row.Item("importe_total") * txtTipoCambio.EditValue
+                        d.Costo_MovimientoD = row.Item("importe_total")
+                        d.Precio_Unitario = row.Item("costo")
+                    End If
+            End Select
             d.Codigo_UniMed = Trim(row.Item("codigo_unimed"))
             d.Precio_venta = 0
             d.Idmaquinaria = 0

@@ -90,23 +90,28 @@ Public Class ConsultasStock_BL
                            "@e", Kardex_BL.Id(IdEmpresa), "@p", If(Texto(Codigo_Producto) = "", "*", Texto(Codigo_Producto)))
     End Function
 
-    ''' <summary>Movements of the products in the dates with the running balance (opening balance included), the unit cost of each entry and the average cost.</summary>
+    ''' <summary>Movements of the products in the dates with the running balance (opening balance included), the unit cost of each entry and the average cost.
+    ''' Each product and warehouse with a balance before Desde opens with a row SALDO INICIAL (idkardex 0) that carries it as an entry of its units and value,
+    ''' so that a running total over the rows starts from it; campo_calculado is each row's entries less exits.</summary>
     Private Shared Function Movimientos(Desde As Date, Hasta As Date, IdAlmacen As Object, Codigo_Producto As String, Moneda As Object) As DataTable
         Dim costo = If(Texto(Moneda) = "002", "d.costo_movimientod", "d.costo_movimiento")
-        Return Datos.Tabla("SELECT * FROM (SELECT k.fecha, k.idkardex, d.secuencia, al.almacen, m.movimiento_almacen, k.codigo_documento, " &
+        Return Datos.Tabla("WITH x AS (SELECT k.fecha, k.idkardex, d.secuencia, al.almacen, m.movimiento_almacen, k.codigo_documento, " &
             "CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS guia, k.glosa, k.nombre AS razon_social, d.codigo_producto AS Codigo, " &
             "p.producto AS Producto, CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS Ingresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS Salidas, " &
-            "SUM(" & Signo & ") OVER (PARTITION BY k.idalmacen, d.codigo_producto ORDER BY k.fecha, k.idkardex, d.secuencia) AS saldo, " & costo & " / NULLIF(d.cantidad, 0) AS Costo, " &
+            Signo & " AS campo_calculado, SUM(" & Signo & ") OVER (PARTITION BY k.idalmacen, d.codigo_producto ORDER BY k.fecha, k.idkardex, d.secuencia) AS saldo, " & costo & " / NULLIF(d.cantidad, 0) AS Costo, " &
             "CASE WHEN k.tipo_movimiento = 'E' THEN " & costo & " / NULLIF(d.cantidad, 0) END AS COSTO_COMPRA_UNITARIO, SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -" & costo & " ELSE " & costo & " END) " &
             "OVER (PARTITION BY k.idalmacen, d.codigo_producto ORDER BY k.fecha, k.idkardex, d.secuencia) / NULLIF(SUM(" & Signo & ") OVER (PARTITION BY k.idalmacen, d.codigo_producto " &
             "ORDER BY k.fecha, k.idkardex, d.secuencia), 0) AS precio_promedio, " &
             "CASE WHEN k.tipo_movimiento = 'E' THEN " & costo & " ELSE 0 END AS cIngresos, CASE WHEN k.tipo_movimiento = 'S' THEN " & costo & " ELSE 0 END AS cSalidas, " &
             "k.idorden AS OC, k.idot AS OT, k.codigo_documento_factura || ' ' || COALESCE(k.numero_documento_factura, '') AS DocTributo, k.idtransaccion AS DocVenta, " &
-            "ao.almacen AS AlmOrigen, ad.almacen AS AlmTrans FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN almacen al ON al.idalmacen = k.idalmacen " &
+            "ao.almacen AS AlmOrigen, ad.almacen AS AlmTrans, k.idalmacen FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN almacen al ON al.idalmacen = k.idalmacen " &
             "LEFT JOIN almacen ao ON ao.idalmacen = k.idalmacen_origen LEFT JOIN almacen ad ON ad.idalmacen = k.idalmacen_destino " &
             "LEFT JOIN almacen_movimiento m ON m.idmovimiento = k.idmovimiento LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
-            "WHERE k.codigo_estado <> '05' AND k.fecha < @h AND (@a = 0 OR k.idalmacen = @a) AND (@p = '' OR d.codigo_producto = @p)) x " &
-            "WHERE x.fecha >= @d ORDER BY x.Codigo, x.fecha, x.idkardex, x.secuencia",
+            "WHERE k.codigo_estado <> '05' AND k.fecha < @h AND (@a = 0 OR k.idalmacen = @a) AND (@p = '' OR d.codigo_producto = @p)) " &
+            "SELECT * FROM x WHERE x.fecha >= @d UNION ALL SELECT CAST(@d AS timestamp), 0, 0, almacen, 'SALDO INICIAL', NULL, NULL, NULL, NULL, Codigo, MAX(Producto), " &
+            "SUM(campo_calculado), 0, SUM(campo_calculado), SUM(campo_calculado), SUM(cIngresos - cSalidas) / NULLIF(SUM(campo_calculado), 0), NULL, " &
+            "SUM(cIngresos - cSalidas) / NULLIF(SUM(campo_calculado), 0), SUM(cIngresos - cSalidas), 0, NULL, NULL, NULL, NULL, NULL, NULL, idalmacen FROM x WHERE x.fecha < @d " &
+            "GROUP BY idalmacen, almacen, Codigo HAVING SUM(campo_calculado) <> 0 OR SUM(cIngresos - cSalidas) <> 0 ORDER BY Codigo, fecha, idkardex, secuencia",
             "@d", Desde.Date, "@h", Hasta.Date.AddDays(1), "@a", Kardex_BL.Id(IdAlmacen), "@p", Codigo_Producto)
     End Function
 

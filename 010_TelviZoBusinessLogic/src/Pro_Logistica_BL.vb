@@ -1,10 +1,10 @@
 ''' <summary>Logistics processes: recalculating a warehouse's kardex costs (weighted average cost per product, in date order).</summary>
 Public Class Pro_Logistica_BL
 
-    ''' <summary>The products with movements in the warehouse (codigo_producto).</summary>
+    ''' <summary>The products with movements in the warehouse (0: in every warehouse), each with its warehouse (codigo_producto, idalmacen).</summary>
     Public Shared Function listaProductosParaREcalculo(ByVal IdAlmacen As Object) As DataTable
-        Return Datos.Tabla("SELECT DISTINCT d.codigo_producto FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idalmacen = @a AND k.codigo_estado <> '05' " &
-                           "ORDER BY d.codigo_producto", "@a", FilasCompras.Id(IdAlmacen))
+        Return Datos.Tabla("SELECT DISTINCT d.codigo_producto, k.idalmacen FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE (@a = 0 OR k.idalmacen = @a) " &
+                           "AND k.codigo_estado <> '05' ORDER BY d.codigo_producto, k.idalmacen", "@a", FilasCompras.Id(IdAlmacen))
     End Function
 
     ''' <summary>Recomputes the cost (costo_movimiento) of the warehouse's movements from the year on: entries raise the

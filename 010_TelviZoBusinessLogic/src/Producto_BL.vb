@@ -98,10 +98,12 @@ Public Class Producto_BL
     Public Shared Function Listar_Todos2(ByVal Filtro As Object, ByVal TipoBusqueda As Object, ByVal Codigo_Categoria As Object, ByVal Codigo_Linea As Object,
                                          ByVal FiltroGeneral As Object, ByVal IdProveedor As Object, ByVal IdAlmacen As Object, ByVal Flag_Con_Stock As Object) As DataTable
         Const Kardex As String = "FROM detalle_kardex d JOIN kardex k ON k.idkardex = d.idkardex WHERE d.codigo_producto = a.codigo_producto AND k.codigo_estado <> '05' AND (@alm = 0 OR k.idalmacen = @alm)"
+        ' the unit cost (soles, dollars) of the product's last line with a cost in the warehouse
+        Dim Ultimo = Function(c As String) "(SELECT d." & c & " / NULLIF(d.cantidad, 0) " & Kardex & " AND d." & c & " > 0 ORDER BY k.fecha DESC, k.idkardex DESC LIMIT 1) AS " & c
         Dim sql = "SELECT x.*, x.stock_fecha AS disponible FROM (" & Lista.Replace("a.precio, ", "").Replace(" FROM producto a ", ", FALSE AS ok, 0.0 AS cantidad, 0.0 AS porc_descuento, " &
             "0 AS idmaquinaria, CAST('' AS varchar(50)) AS codigo_producto_conversion, CAST(NULL AS varchar(20)) AS cuenta_consumo, CAST(NULL AS varchar(20)) AS cuenta_costo, " &
             "COALESCE((SELECT SUM(CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END) " & Kardex & "), 0) AS stock_fecha, " &
-            "(SELECT MAX(d.costo_movimiento / NULLIF(d.cantidad, 0)) " & Kardex & " AND d.idkardex = (SELECT MAX(d2.idkardex) FROM detalle_kardex d2 WHERE d2.codigo_producto = a.codigo_producto)) AS costo_movimiento, " &
+            Ultimo("costo_movimiento") & ", " & Ultimo("costo_movimientod") & ", " &
             "COALESCE((SELECT MAX(c.precio_compra) FROM producto_compra c WHERE c.codigo_producto = a.codigo_producto AND (@prov = 0 OR c.idpersona = @prov)), 0) AS importe, " &
             "(SELECT MAX(m.abreviado) FROM producto_compra c JOIN moneda m ON m.codigo_moneda = c.codigo_moneda_compra WHERE c.codigo_producto = a.codigo_producto) AS moneda_abreviado, " &
             "(SELECT MAX(c.codigo_moneda_compra) FROM producto_compra c WHERE c.codigo_producto = a.codigo_producto AND c.idpersona = @prov) AS codigo_moneda, " &

@@ -19,14 +19,14 @@ Public Class Requerimiento_Kardex_BL
                            "@d", Kardex_BL.Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Kardex_BL.Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
     End Function
 
-    ''' <summary>Lines with product, pending quantity and the stock of the requirement's warehouse.</summary>
+    ''' <summary>Lines with product, pending quantity and the stock of the requirement's warehouse, and what it leaves (StockDisponible, which the fabric requirement checks).</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal IdRequerimiento As Object) As DataTable
-        Return Datos.Tabla("SELECT rd.idrequerimiento, rd.secuencia, rd.codigo_producto, p.producto, p.codigo_unimed AS unidad_medida, rd.cantidad, rd.cantidad_atendida, " &
+        Return Datos.Tabla("SELECT x.*, x.stock - x.cantidad AS ""StockDisponible"" FROM (SELECT rd.idrequerimiento, rd.secuencia, rd.codigo_producto, p.producto, p.codigo_unimed AS unidad_medida, rd.cantidad, rd.cantidad_atendida, " &
             "rd.cantidad - rd.cantidad_atendida AS cantidad_pendiente, rd.partida, rd.idmaquinaria, " &
             "COALESCE((SELECT MIN(c.codigo_compra) FROM producto_compra c WHERE c.codigo_producto = rd.codigo_producto), '') AS codigo_compra, COALESCE((SELECT " & Kardex_BL.Stock & " " & Kardex_BL.Movs &
             " AND d.codigo_producto = rd.codigo_producto AND k.idalmacen = r.idalmacen), 0) AS stock FROM requerimiento_kardex_detalle rd " &
             "JOIN requerimiento_kardex r ON r.idrequerimiento = rd.idrequerimiento LEFT JOIN producto p ON p.codigo_producto = rd.codigo_producto " &
-            "WHERE rd.idrequerimiento = @id ORDER BY rd.secuencia", "@id", Kardex_BL.Id(IdRequerimiento))
+            "WHERE rd.idrequerimiento = @id) x ORDER BY x.secuencia", "@id", Kardex_BL.Id(IdRequerimiento))
     End Function
 
     Public Shared Function Obtener_Cabecera(ByVal IdRequerimiento As Object) As Requerimiento_Kardex_BE
@@ -57,6 +57,8 @@ Public Class Requerimiento_Kardex_BL
                 "@Fecha_Entrega, @Obs, @Tipo_Persona, @IdProyecto, @Idlocal_origen, @Idlocal_destino, @IdAlmacen_origen, @IdAlmacen_destino, @Idinterface, @Idtipo_reposicion, @trf, " &
                 "COALESCE(NULLIF(@Codigo_Estado, ''), '03'), @IdAuditoria)", Datos.DeBE(BE, "@trf", If(Transferencia, "S", "N")))
             Lineas(l, BE)
+            ' its document's series moves on to the number used
+            Documento_Serie_BL.Avanzar(l, BE.Codigo_Documento, BE.Numero_Serie, BE.Numero_Documento)
             l.Confirmar()
         End Using
         Return BE.IdRequerimiento

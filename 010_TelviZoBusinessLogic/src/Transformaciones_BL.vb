@@ -2,9 +2,11 @@
 ''' with the services of purchase orders charged to them (flag_servicio). The exit and entry documents are kardex documents linked by confirmaMovimiento.</summary>
 Public Class Transformaciones_BL
 
+    ''' <summary>The lines of the transformation (none for 0); a service line's costo_unitario is its total, as the screen saves it.</summary>
     Private Shared Function Lineas(Id As Object, EntradaSalida As String, Servicio As String) As DataTable
-        Return Datos.Tabla("SELECT d.secuencia, d.codigo_producto, p.producto, p.codigo_unimed, d.cantidad, d.costo_unitario AS costo, d.cantidad * d.costo_unitario AS importe_total, " &
-            "d.precio_unitario, d.idorden, o.numero_orden, o.codigo_moneda AS simbolo_moneda FROM transformacion_detalle d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
+        Return Datos.Tabla("SELECT d.secuencia, d.codigo_producto, p.producto, p.codigo_unimed, d.cantidad, d.costo_unitario AS costo, " &
+            "CASE WHEN d.flag_servicio = 'S' THEN d.costo_unitario ELSE d.cantidad * d.costo_unitario END AS importe_total, d.precio_unitario, d.idorden, o.numero_orden, " &
+            "o.fecha_emision, o.codigo_moneda AS simbolo_moneda FROM transformacion_detalle d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
             "LEFT JOIN compras_orden_cabecera o ON o.idorden = d.idorden WHERE d.idtransformacion = @id AND d.entrada_salida = @es AND d.flag_servicio = @s ORDER BY d.secuencia",
             "@id", Kardex_BL.Id(Id), "@es", EntradaSalida, "@s", Servicio)
     End Function
@@ -17,13 +19,9 @@ Public Class Transformaciones_BL
         Return Lineas(IdTransformacion, "S", "N")
     End Function
 
-    ''' <summary>The services charged to the transformation; for a new one (0), the service lines (flag_inventario N) of approved purchase orders not yet charged.</summary>
+    ''' <summary>The services charged to the transformation (none for a new one, 0: the screen adds them from the orders, VisorDetelleOrden).</summary>
     Public Function TraerServicios(ByVal IdTransformacion As Object) As DataTable
-        If Kardex_BL.Id(IdTransformacion) > 0 Then Return Lineas(IdTransformacion, "E", "S")
-        Return Datos.Tabla("SELECT d.secuencia, d.codigo_producto, d.descripcion_articulo AS producto, d.codigo_unimed, d.cantidad, d.precio_unitario AS costo, d.importe_total, " &
-            "d.precio_unitario, o.idorden, o.numero_orden, o.codigo_moneda AS simbolo_moneda FROM compras_orden_detalle d JOIN compras_orden_cabecera o ON o.idorden = d.idorden " &
-            "WHERE d.flag_inventario = 'N' AND o.codigo_estado = '25' AND NOT EXISTS (SELECT 1 FROM transformacion_detalle t JOIN transformacion x ON x.idtransformacion = t.idtransformacion " &
-            "WHERE t.idorden = d.idorden AND t.codigo_producto = d.codigo_producto AND x.codigo_estado <> '05') ORDER BY o.numero_orden, d.secuencia")
+        Return Lineas(IdTransformacion, "E", "S")
     End Function
 
     ''' <summary>The transformations issued between the two dates (the list screen).</summary>
