@@ -90,7 +90,8 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
-    ''' <summary>Requerimientos > Nuevo: the RQ document's series of the branch is offered, and a requirement of two lines is saved under it.</summary>
+    ''' <summary>Requerimientos > Nuevo: the RQ document's series of the branch is offered, and a requirement of two lines is saved under it;
+    ''' the series moves on to its number, which the next requirement follows.</summary>
     <Fact>
     Public Sub RequerimientoDeDosLineasSeGrabaConLaSerieDelDocumento()
         Dim glosa = "REQUERIMIENTO " & Now.Ticks
@@ -121,6 +122,8 @@ Public Class PantallasComprasInventarioTests
         End Using
         Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM requerimiento_kardex_detalle d JOIN requerimiento_kardex c ON c.idrequerimiento = d.idrequerimiento " &
                                       "WHERE c.obs = @g AND c.codigo_documento = 'RQ' AND c.numero_serie = 1", "@g", glosa)))
+        Assert.Equal(CInt(Ejecutar("SELECT numero_documento FROM requerimiento_kardex WHERE obs = @g", "@g", glosa)),
+                     CInt(Ejecutar("SELECT numero_actual FROM documento_serie WHERE codigo_documento = 'RQ' AND numero_serie = 1")))
     End Sub
 
 End Class

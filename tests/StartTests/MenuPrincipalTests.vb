@@ -71,6 +71,48 @@ Public Class MenuPrincipalTests
         End Try
     End Sub
 
+    ''' <summary>The replenishment local that the menu's row opens (ReposicionesTipoEdit) is a new one, which Grabar saves.</summary>
+    <Fact>
+    Public Sub UnLocalDeReposicionDelMenuSeGrabaComoNuevo()
+        Dim local = "LOCAL MENU " & Now.Ticks
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla As ReposicionesTipoEdit = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "ReposicionesTipoEdit"))
+                CObj(pantalla.Controls.Find("txtLocal", True).Single()).EditValue = local
+                CObj(pantalla.Controls.Find("cboAlmacen", True).Single()).Codigo = "1"
+                CObj(pantalla.Controls.Find("txtPrioridad", True).Single()).EditValue = 3
+                pantalla.Grabar()
+            End Using
+            Assert.Equal(1, ReposicionesLocal_BL.Listar_Todos("a.local = '" & local & "' AND a.prioridad = 3 AND a.idalmacen = 1").Rows.Count)
+        Finally
+            Ejecutar("DELETE FROM reposicion_local WHERE local = @l", "@l", local)
+        End Try
+    End Sub
+
+    ''' <summary>Saldo Inicial del Producto (220) asks for a saved balance or a new one (Nuevo), opens beside Saldos Iniciales (219), and a new one
+    ''' has its warehouses to choose.</summary>
+    <Fact>
+    Public Sub UnSaldoInicialNuevoSeAbreJuntoALaAperturaConSusAlmacenes()
+        Dim reloj As New Timer With {.Interval = 300}
+        AddHandler reloj.Tick,
+            Sub()
+                Dim lista = Application.OpenForms.OfType(Of DevExpress.XtraEditors.XtraForm).FirstOrDefault(Function(f) f.Modal)
+                If lista Is Nothing Then Return
+                reloj.Stop()
+                lista.Controls.OfType(Of FlowLayoutPanel).Single().Controls.OfType(Of DevExpress.XtraEditors.SimpleButton).Single(Function(b) b.Text = "Nuevo").PerformClick()
+            End Sub
+        reloj.Start()
+        Using principal As New Principal
+            principal.Show()
+            principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "AperturarSaldosIniciales"))
+            Dim saldo As Form = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "SaldosInicialesEdit"))
+            reloj.Dispose()
+            Assert.Contains(saldo, principal.MdiChildren)
+            Assert.NotNull(CObj(saldo.Controls.Find("cbAlmacen", True).Single()).Properties.DataSource)
+        End Using
+    End Sub
+
     ''' <summary>Runs the statement on the program's connection; values come in name/value pairs.</summary>
     Private Sub Ejecutar(sql As String, ParamArray valores() As Object)
         Using cn As New SqlConnection(General.Conexion()), cmd As New SqlCommand(sql, cn)

@@ -1,0 +1,203 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+Imports TelviZo.BusinessLogic
+
+''' <summary>Inventory and replenishment screens of issue 59: the kardex by warehouse, the product picker, the fabric/supplies requirement,
+''' the transformation, the transfers' exits and the kardex recalculation, on products and documents the test makes.</summary>
+Public Class PantallasInventarioReposicionTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    ''' <summary>A product of its own (active, unit 01).</summary>
+    Private Shared Function Producto() As String
+        Dim p = "I59" & Now.Ticks
+        Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_estado) VALUES (@p, @p, '01', '01')", "@p", p)
+        Return p
+    End Function
+
+    ''' <summary>A warehouse document of one line as the warehouse screens save it (costo_movimiento is the line's total); its id.</summary>
+    Private Shared Function Parte(IdAlmacen As Integer, Entrada As Boolean, p As String, Cantidad As Decimal, Total As Decimal, Fecha As Date) As Integer
+        Return Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = IdAlmacen, .IdMovimiento = If(Entrada, 1, 2), .Codigo_Documento = If(Entrada, "007", "008"), .Fecha = Fecha,
+            .Codigo_Moneda = "01", .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = Cantidad,
+            .Costo_Movimiento = Total, .Costo_MovimientoD = Total / 4}}}, Nothing, Nothing, Nothing, Nothing)
+    End Function
+
+    ''' <summary>Answers Sí to every confirmation while the action runs.</summary>
+    Private Shared Sub Confirmando(accion As Action)
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                       f.Aceptar(True)
+                                   Next
+                               End Sub
+            t.Start()
+            accion()
+        End Using
+    End Sub
+
+    Private Shared Sub Esperar(hecho As Func(Of Boolean))
+        Dim fin = Now.AddSeconds(60)
+        While Not hecho() AndAlso Now < fin
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    ''' <summary>Del a date after the stock came in: the period opens with the balance before it, and the footer's I-S is the closing balance.</summary>
+    <Fact>
+    Public Sub KardexDelPeriodoEmpiezaEnElSaldoAnterior()
+        Dim p = Producto()
+        Parte(1, True, p, 10, 50, Today.AddDays(-40))
+        Parte(1, False, p, 4, 20, Now)
+        Using pantalla As New KardexAlmacen
+            pantalla.Show()
+            Ctl(pantalla, "cbAlmacen").EditValue = 1
+            Ctl(pantalla, "deFechaInicio").EditValue = Today
+            Ctl(pantalla, "busProducto").Codigo = p
+            pantalla.actualizar_inicio()
+            pantalla.actualizar_fin()
+            Dim filas = CType(Ctl(pantalla, "gcPrincipal").DataSource, DataTable)
+            Assert.Equal({10D, 6D}, filas.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("saldo"))))
+            Assert.Equal({50D, 30D}, filas.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("costo"))))
+            Assert.Equal(6D, CDec(filas.Compute("SUM(campo_calculado)", "")))
+        End Using
+    End Sub
+
+    ''' <summary>The picker of a warehouse document shows the unit cost of the product's last costed line there, in soles and dollars.</summary>
+    <Fact>
+    Public Sub SelectorDeProductosMuestraElUltimoCostoUnitario()
+        Dim p = Producto()
+        Parte(1, True, p, 10, 50, Now.AddMinutes(-2))
+        Parte(1, True, p, 2, 0, Now.AddMinutes(-1))
+        Using pantalla As New ProductosInvetarios With {.Idalmacen = 1, .Entrada_salida = "E"}
+            pantalla.Show()
+            Ctl(pantalla, "txtFlitro").EditValue = p
+            pantalla.Actualizar()
+            Esperar(Function() Ctl(pantalla, "gcProductos").DataSource IsNot Nothing)
+            Dim fila = CType(Ctl(pantalla, "gcProductos").DataSource, DataTable).Select("codigo_producto = '" & p & "'").Single()
+            Assert.Equal(5D, CDec(fila("costo_movimiento")))
+            Assert.Equal(1.25D, CDec(fila("costo_movimientod")))
+        End Using
+    End Sub
+
+    ''' <summary>Requerimientos de Telas - Suministros > Nuevo: the CD is offered as the origin, and a supplies requirement of two lines to the store saves.</summary>
+    <Fact>
+    Public Sub RequerimientoDeSuministrosDesdeElCDSeGraba()
+        Dim glosa = "AVIOS " & Now.Ticks
+        Confirmando(Sub()
+                        Using pantalla As New Tran_Requerimiento_Kardex_Edit_TRF
+                            pantalla.Id_Registro = 0
+                            pantalla.Show()
+                            Ctl(pantalla, "busDocumento").Codigo = "RQ"
+                            Ctl(pantalla, "busAreaTrabajo").Codigo = "02"
+                            Ctl(pantalla, "cboTRF").EditValue = 3
+                            Ctl(pantalla, "cboLocalOrigen").Codigo = "1"
+                            Ctl(pantalla, "cboLocalDestino").Codigo = "2"
+                            Ctl(pantalla, "txtComentario").EditValue = glosa
+                            Dim lineas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)
+                            For Each p In {"1000100001", "1000100002"}
+                                Dim r = lineas.NewRow()
+                                r("codigo_producto") = p
+                                r("cantidad") = 1
+                                r("StockDisponible") = 0
+                                lineas.Rows.Add(r)
+                            Next
+                            pantalla.Grabar()
+                        End Using
+                    End Sub)
+        Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM requerimiento_kardex_detalle d JOIN requerimiento_kardex c ON c.idrequerimiento = d.idrequerimiento " &
+                                      "WHERE c.obs = @g AND c.idlocal_origen = 1 AND c.idalmacen_origen = 511 AND c.idalmacen_destino = 2", "@g", glosa)))
+    End Sub
+
+    ''' <summary>A new transformation brings no service lines (an approved order's open service line stays out), and its exit document keeps the
+    ''' series typed in its header and values each line at the consumed cost.</summary>
+    <Fact>
+    Public Sub TransformacionNuevaSinServiciosAjenosYSalidaConSerieYCosto()
+        Dim orden = CInt(Ejecutar("INSERT INTO compras_orden_cabecera (idpersona, fecha_emision, codigo_moneda, codigo_estado) VALUES (2, @f, '01', '25') RETURNING idorden", "@f", Now))
+        Ejecutar("INSERT INTO compras_orden_detalle (idorden, secuencia, codigo_producto, cantidad, precio_unitario, importe_total, flag_inventario) VALUES (@o, 1, 'SERV', 6, 840, 5040, 'N')", "@o", orden)
+        Dim p = Producto(), nuevo = Producto()
+        Dim glosa = "TRANSFORMACION " & Now.Ticks
+        Dim responder As EventHandler = Sub(s, e)
+                                            For Each f In Application.OpenForms.OfType(Of CabeceraGuias).ToList()
+                                                Ctl(f, "txtSerie").EditValue = 1
+                                                Ctl(f, "txtNumero").EditValue = 900001
+                                                Ctl(f, "cboMovimiento").EditValue = 10
+                                                Ctl(f, "cboPersona").EditValue = 2
+                                                f.Aceptar()
+                                            Next
+                                        End Sub
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, responder
+            Confirmando(Sub()
+                            t.Start()
+                            Using pantalla As New TransformacionesEdit With {.Idtransformacion = 0, .Padre = New Transformaciones}
+                                pantalla.Show()
+                                Dim campo = Function(n As String) CType(GetType(TransformacionesEdit).GetField(n, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable)
+                                Assert.Equal(0, campo("TBServicios").Rows.Count)
+                                Ctl(pantalla, "cboAlmacen").EditValue = 1
+                                Ctl(pantalla, "txtObs").EditValue = glosa
+                                Dim s = campo("TBSalida").NewRow(), e = campo("TBIngreso").NewRow()
+                                s("codigo_producto") = p : s("codigo_unimed") = "01" : s("cantidad") = 4 : s("costo") = 5 : s("importe_total") = 20
+                                e("codigo_producto") = nuevo : e("codigo_unimed") = "01" : e("cantidad") = 4
+                                campo("TBSalida").Rows.Add(s)
+                                campo("TBIngreso").Rows.Add(e)
+                                pantalla.guardar()
+                            End Using
+                        End Sub)
+        End Using
+        Dim id = CInt(Ejecutar("SELECT idtransformacion FROM transformacion WHERE obs = @g", "@g", glosa))
+        Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM transformacion_detalle WHERE idtransformacion = @t AND flag_servicio = 'S'", "@t", id)))
+        Assert.Equal(1, CInt(Ejecutar("SELECT k.numero_serie FROM kardex k JOIN transformacion t ON t.idkardex_salida = k.idkardex WHERE t.idtransformacion = @t", "@t", id)))
+        Assert.Equal(20D, CDec(Ejecutar("SELECT d.costo_movimiento FROM detalle_kardex d JOIN transformacion t ON t.idkardex_salida = d.idkardex WHERE t.idtransformacion = @t", "@t", id)))
+    End Sub
+
+    ''' <summary>Nuevo Salida on a type 1 transfer (Transferencias, TransferenciasTiendas) and on a type 2 one (DevolucionCD) writes its exit with the
+    ''' warehouse transfer's exit movement.</summary>
+    <Fact>
+    Public Sub SalidaDeTransferenciaTipo1Y2LlevaMovimiento()
+        For Each caso In {New Tuple(Of Form, Integer)(New TransferenciasTiendas, 1), New Tuple(Of Form, Integer)(New DevolucionCD, 2)}
+            Dim id = CInt(Ejecutar("INSERT INTO reposicion_cabecera (idalmacen_origen, idalmacen_destino, codigo_estado, fecha_emision, idtipo, glosa) " &
+                                   "VALUES (1, 2, '09', @f, @t, 'PRUEBA I59') RETURNING idreposicion", "@f", Now, "@t", caso.Item2))
+            Ejecutar("INSERT INTO reposicion_detalle (idreposicion, iditem, codigo_producto, cantidad) VALUES (@r, 1, '1000100001', 1)", "@r", id)
+            Using pantalla = caso.Item1
+                pantalla.Show()
+                ' the list's own load first, which would bind its table over the one set below
+                Esperar(Function() Ctl(pantalla, "gcPrincipal").DataSource IsNot Nothing)
+                Ctl(pantalla, "deFechaInicio").EditValue = Today
+                Ctl(pantalla, "deFechaFin").EditValue = Today
+                Ctl(pantalla, "gcPrincipal").DataSource = Reposiciones_BL.transferenciaPorTienda(Today, Today, 1, "a.idreposicion = " & id)
+                ' the lines its dispatch (TransferenciaTiendaEdit) hands back, one unit dispatched
+                Dim despacho = Reposiciones_BL.Listar_Todos_Detalle(id)
+                despacho.Columns.Add("por_despachar", GetType(Decimal))
+                despacho.Columns.Add("codigo_unimed")
+                despacho.Rows(0)("por_despachar") = 1D
+                despacho.Rows(0)("codigo_unimed") = "01"
+                pantalla.GetType().GetField("TBTemp", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, despacho)
+                Confirmando(Sub() CallByName(pantalla, "recepcionar", CallType.Method))
+            End Using
+            Assert.Equal(3, CInt(Ejecutar("SELECT idmovimiento FROM kardex WHERE idreposicion = @r", "@r", id)))
+        Next
+    End Sub
+
+    ''' <summary>Recalcular Stock of a warehouse values each exit of its products at the average cost of the entries before it.</summary>
+    <Fact>
+    Public Sub RecalcularStockValoraLasSalidasDelAlmacen()
+        Dim almacen = CInt(Ejecutar("INSERT INTO almacen (almacen, idsucursal) VALUES ('ALMACEN RECALCULO I59', 1) RETURNING idalmacen"))
+        Dim p = Producto()
+        Parte(almacen, True, p, 10, 50, Now.AddMinutes(-2))
+        Dim salida = Parte(almacen, False, p, 4, 0, Now.AddMinutes(-1))
+        Confirmando(Sub()
+                        Using pantalla As New Recalcularkardex
+                            pantalla.Show()
+                            Ctl(pantalla, "cbAlmacen").EditValue = almacen
+                            pantalla.proceso2()
+                            Esperar(Function() pantalla.IsDisposed OrElse Not pantalla.Visible)
+                        End Using
+                    End Sub)
+        Assert.Equal(20D, CDec(Ejecutar("SELECT costo_movimiento FROM detalle_kardex WHERE idkardex = @k", "@k", salida)))
+    End Sub
+
+End Class
