@@ -1,8 +1,10 @@
 Imports System.Data.SqlClient
 Imports System.Reflection
 Imports System.Windows.Forms
+Imports Mantenimientos.Win
 
-''' <summary>What the screen tests share: a screen's control by name, and one SQL statement with @named values.</summary>
+''' <summary>What the screen tests share: a screen's control by name, one SQL statement with @named values, an action whose confirmations
+''' are answered, and the lines of a document's grid.</summary>
 Module Pantalla
 
     ''' <summary>A control or bar item of the screen (its designer's fields are Friend).</summary>
@@ -20,5 +22,29 @@ Module Pantalla
             Return cmd.ExecuteScalar()
         End Using
     End Function
+
+    ''' <summary>Runs the action answering Sí to every confirmation (Mensaje_Confirmacion) it opens.</summary>
+    Sub Confirmando(accion As Action)
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                       f.Aceptar(True)
+                                   Next
+                               End Sub
+            t.Start()
+            accion()
+        End Using
+    End Sub
+
+    ''' <summary>Adds a line of the quantity for each product to the table of the screen's grid GridControl1, as its product picker would.</summary>
+    Sub Lineas(pantalla As Form, cantidad As Decimal, ParamArray productos() As String)
+        Dim tabla = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)
+        For Each p In productos
+            Dim r = tabla.NewRow()
+            r("codigo_producto") = p
+            r("cantidad") = cantidad
+            tabla.Rows.Add(r)
+        Next
+    End Sub
 
 End Module

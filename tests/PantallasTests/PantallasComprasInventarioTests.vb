@@ -95,30 +95,16 @@ Public Class PantallasComprasInventarioTests
     <Fact>
     Public Sub RequerimientoDeDosLineasSeGrabaConLaSerieDelDocumento()
         Dim glosa = "REQUERIMIENTO " & Now.Ticks
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub(s, e)
-                                   For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
-                                       f.Aceptar(True)
-                                   Next
-                               End Sub
-            t.Start()
-            Using pantalla As New Tran_Requerimiento_Kardex_Edit
-                pantalla.Id_Registro = 0
-                pantalla.Show()
-                Ctl(pantalla, "busDocumento").Codigo = "RQ"
-                Ctl(pantalla, "busAreaTrabajo").Codigo = "02"
-                Ctl(pantalla, "busAlmacen").Codigo = "1"
-                Ctl(pantalla, "cboProveedores").Codigo = "2"
-                Ctl(pantalla, "txtComentario").EditValue = glosa
-                Dim lineas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)
-                For Each p In {"1000100001", "1000100002"}
-                    Dim r = lineas.NewRow()
-                    r("codigo_producto") = p
-                    r("cantidad") = 2
-                    lineas.Rows.Add(r)
-                Next
-                pantalla.Grabar()
-            End Using
+        Using pantalla As New Tran_Requerimiento_Kardex_Edit
+            pantalla.Id_Registro = 0
+            pantalla.Show()
+            Ctl(pantalla, "busDocumento").Codigo = "RQ"
+            Ctl(pantalla, "busAreaTrabajo").Codigo = "02"
+            Ctl(pantalla, "busAlmacen").Codigo = "1"
+            Ctl(pantalla, "cboProveedores").Codigo = "2"
+            Ctl(pantalla, "txtComentario").EditValue = glosa
+            Lineas(pantalla, 2, "1000100001", "1000100002")
+            Confirmando(AddressOf pantalla.Grabar)
         End Using
         Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM requerimiento_kardex_detalle d JOIN requerimiento_kardex c ON c.idrequerimiento = d.idrequerimiento " &
                                       "WHERE c.obs = @g AND c.codigo_documento = 'RQ' AND c.numero_serie = 1", "@g", glosa)))

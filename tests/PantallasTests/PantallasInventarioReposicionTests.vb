@@ -11,10 +11,11 @@ Public Class PantallasInventarioReposicionTests
         Entorno.Iniciar()
     End Sub
 
-    ''' <summary>A product of its own (active, unit 01).</summary>
-    Private Shared Function Producto() As String
+    ''' <summary>A product of its own (active, unit 01); with Ingreso, an entry of 10 units worth 50 in warehouse 1 on that date.</summary>
+    Private Shared Function Producto(Optional Ingreso As Date = Nothing) As String
         Dim p = "I59" & Now.Ticks
         Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_estado) VALUES (@p, @p, '01', '01')", "@p", p)
+        If Ingreso <> Nothing Then Parte(1, True, p, 10, 50, Ingreso)
         Return p
     End Function
 
@@ -24,19 +25,6 @@ Public Class PantallasInventarioReposicionTests
             .Codigo_Moneda = "01", .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = Cantidad,
             .Costo_Movimiento = Total, .Costo_MovimientoD = Total / 4}}}, Nothing, Nothing, Nothing, Nothing)
     End Function
-
-    ''' <summary>Answers Sí to every confirmation while the action runs.</summary>
-    Private Shared Sub Confirmando(accion As Action)
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
-                                       f.Aceptar(True)
-                                   Next
-                               End Sub
-            t.Start()
-            accion()
-        End Using
-    End Sub
 
     Private Shared Sub Esperar(hecho As Func(Of Boolean))
         Dim fin = Now.AddSeconds(60)
@@ -49,8 +37,7 @@ Public Class PantallasInventarioReposicionTests
     ''' <summary>Del a date after the stock came in: the period opens with the balance before it, and the footer's I-S is the closing balance.</summary>
     <Fact>
     Public Sub KardexDelPeriodoEmpiezaEnElSaldoAnterior()
-        Dim p = Producto()
-        Parte(1, True, p, 10, 50, Today.AddDays(-40))
+        Dim p = Producto(Today.AddDays(-40))
         Parte(1, False, p, 4, 20, Now)
         Using pantalla As New KardexAlmacen
             pantalla.Show()
@@ -69,8 +56,7 @@ Public Class PantallasInventarioReposicionTests
     ''' <summary>The picker of a warehouse document shows the unit cost of the product's last costed line there, in soles and dollars.</summary>
     <Fact>
     Public Sub SelectorDeProductosMuestraElUltimoCostoUnitario()
-        Dim p = Producto()
-        Parte(1, True, p, 10, 50, Now.AddMinutes(-2))
+        Dim p = Producto(Now.AddMinutes(-2))
         Parte(1, True, p, 2, 0, Now.AddMinutes(-1))
         Using pantalla As New ProductosInvetarios With {.Idalmacen = 1, .Entrada_salida = "E"}
             pantalla.Show()
@@ -97,14 +83,7 @@ Public Class PantallasInventarioReposicionTests
                             Ctl(pantalla, "cboLocalOrigen").Codigo = "1"
                             Ctl(pantalla, "cboLocalDestino").Codigo = "2"
                             Ctl(pantalla, "txtComentario").EditValue = glosa
-                            Dim lineas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)
-                            For Each p In {"1000100001", "1000100002"}
-                                Dim r = lineas.NewRow()
-                                r("codigo_producto") = p
-                                r("cantidad") = 1
-                                r("StockDisponible") = 0
-                                lineas.Rows.Add(r)
-                            Next
+                            Lineas(pantalla, 1, "1000100001", "1000100002")
                             pantalla.Grabar()
                         End Using
                     End Sub)
@@ -118,40 +97,46 @@ Public Class PantallasInventarioReposicionTests
     Public Sub TransformacionNuevaSinServiciosAjenosYSalidaConSerieYCosto()
         Dim orden = CInt(Ejecutar("INSERT INTO compras_orden_cabecera (idpersona, fecha_emision, codigo_moneda, codigo_estado) VALUES (2, @f, '01', '25') RETURNING idorden", "@f", Now))
         Ejecutar("INSERT INTO compras_orden_detalle (idorden, secuencia, codigo_producto, cantidad, precio_unitario, importe_total, flag_inventario) VALUES (@o, 1, 'SERV', 6, 840, 5040, 'N')", "@o", orden)
-        Dim p = Producto(), nuevo = Producto()
-        Dim glosa = "TRANSFORMACION " & Now.Ticks
-        Dim responder As EventHandler = Sub(s, e)
-                                            For Each f In Application.OpenForms.OfType(Of CabeceraGuias).ToList()
-                                                Ctl(f, "txtSerie").EditValue = 1
-                                                Ctl(f, "txtNumero").EditValue = 900001
-                                                Ctl(f, "cboMovimiento").EditValue = 10
-                                                Ctl(f, "cboPersona").EditValue = 2
-                                                f.Aceptar()
-                                            Next
-                                        End Sub
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, responder
-            Confirmando(Sub()
-                            t.Start()
-                            Using pantalla As New TransformacionesEdit With {.Idtransformacion = 0, .Padre = New Transformaciones}
-                                pantalla.Show()
-                                Dim campo = Function(n As String) CType(GetType(TransformacionesEdit).GetField(n, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable)
-                                Assert.Equal(0, campo("TBServicios").Rows.Count)
-                                Ctl(pantalla, "cboAlmacen").EditValue = 1
-                                Ctl(pantalla, "txtObs").EditValue = glosa
-                                Dim s = campo("TBSalida").NewRow(), e = campo("TBIngreso").NewRow()
-                                s("codigo_producto") = p : s("codigo_unimed") = "01" : s("cantidad") = 4 : s("costo") = 5 : s("importe_total") = 20
-                                e("codigo_producto") = nuevo : e("codigo_unimed") = "01" : e("cantidad") = 4
-                                campo("TBSalida").Rows.Add(s)
-                                campo("TBIngreso").Rows.Add(e)
-                                pantalla.guardar()
-                            End Using
-                        End Sub)
-        End Using
-        Dim id = CInt(Ejecutar("SELECT idtransformacion FROM transformacion WHERE obs = @g", "@g", glosa))
-        Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM transformacion_detalle WHERE idtransformacion = @t AND flag_servicio = 'S'", "@t", id)))
-        Assert.Equal(1, CInt(Ejecutar("SELECT k.numero_serie FROM kardex k JOIN transformacion t ON t.idkardex_salida = k.idkardex WHERE t.idtransformacion = @t", "@t", id)))
-        Assert.Equal(20D, CDec(Ejecutar("SELECT d.costo_movimiento FROM detalle_kardex d JOIN transformacion t ON t.idkardex_salida = d.idkardex WHERE t.idtransformacion = @t", "@t", id)))
+        Try
+            Dim p = Producto(), nuevo = Producto()
+            Dim glosa = "TRANSFORMACION " & Now.Ticks
+            Dim responder As EventHandler = Sub(s, e)
+                                                For Each f In Application.OpenForms.OfType(Of CabeceraGuias).ToList()
+                                                    Ctl(f, "txtSerie").EditValue = 1
+                                                    Ctl(f, "txtNumero").EditValue = 900001
+                                                    Ctl(f, "cboMovimiento").EditValue = 10
+                                                    Ctl(f, "cboPersona").EditValue = 2
+                                                    f.Aceptar()
+                                                Next
+                                            End Sub
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, responder
+                Confirmando(Sub()
+                                t.Start()
+                                Using pantalla As New TransformacionesEdit With {.Idtransformacion = 0, .Padre = New Transformaciones}
+                                    pantalla.Show()
+                                    Dim campo = Function(n As String) CType(GetType(TransformacionesEdit).GetField(n, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable)
+                                    Assert.Equal(0, campo("TBServicios").Rows.Count)
+                                    Ctl(pantalla, "cboAlmacen").EditValue = 1
+                                    Ctl(pantalla, "txtObs").EditValue = glosa
+                                    Dim s = campo("TBSalida").NewRow(), e = campo("TBIngreso").NewRow()
+                                    s("codigo_producto") = p : s("codigo_unimed") = "01" : s("cantidad") = 4 : s("costo") = 5 : s("importe_total") = 20
+                                    e("codigo_producto") = nuevo : e("codigo_unimed") = "01" : e("cantidad") = 4
+                                    campo("TBSalida").Rows.Add(s)
+                                    campo("TBIngreso").Rows.Add(e)
+                                    pantalla.guardar()
+                                End Using
+                            End Sub)
+            End Using
+            Dim id = CInt(Ejecutar("SELECT idtransformacion FROM transformacion WHERE obs = @g", "@g", glosa))
+            Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM transformacion_detalle WHERE idtransformacion = @t AND flag_servicio = 'S'", "@t", id)))
+            Assert.Equal(1, CInt(Ejecutar("SELECT k.numero_serie FROM kardex k JOIN transformacion t ON t.idkardex_salida = k.idkardex WHERE t.idtransformacion = @t", "@t", id)))
+            Assert.Equal(20D, CDec(Ejecutar("SELECT d.costo_movimiento FROM detalle_kardex d JOIN transformacion t ON t.idkardex_salida = d.idkardex WHERE t.idtransformacion = @t", "@t", id)))
+        Finally
+            ' the order is the test's own: its open service line is left to no other transformation
+            Ejecutar("DELETE FROM compras_orden_detalle WHERE idorden = @o", "@o", orden)
+            Ejecutar("DELETE FROM compras_orden_cabecera WHERE idorden = @o", "@o", orden)
+        End Try
     End Sub
 
     ''' <summary>Nuevo Salida on a type 1 transfer (Transferencias, TransferenciasTiendas) and on a type 2 one (DevolucionCD) writes its exit with the
@@ -185,7 +170,9 @@ Public Class PantallasInventarioReposicionTests
     ''' <summary>Recalcular Stock of a warehouse values each exit of its products at the average cost of the entries before it.</summary>
     <Fact>
     Public Sub RecalcularStockValoraLasSalidasDelAlmacen()
-        Dim almacen = CInt(Ejecutar("INSERT INTO almacen (almacen, idsucursal) VALUES ('ALMACEN RECALCULO I59', 1) RETURNING idalmacen"))
+        ' a warehouse of the test's own, whose products are only the test's
+        Ejecutar("INSERT INTO almacen (almacen, idsucursal) SELECT 'ALMACEN RECALCULO I59', 1 WHERE NOT EXISTS (SELECT 1 FROM almacen WHERE almacen = 'ALMACEN RECALCULO I59')")
+        Dim almacen = CInt(Ejecutar("SELECT MIN(idalmacen) FROM almacen WHERE almacen = 'ALMACEN RECALCULO I59'"))
         Dim p = Producto()
         Parte(almacen, True, p, 10, 50, Now.AddMinutes(-2))
         Dim salida = Parte(almacen, False, p, 4, 0, Now.AddMinutes(-1))

@@ -141,15 +141,7 @@ Public Class PantallasPuntoVentaTests
             Ctl(pantalla, "cbCaja").EditValue = cajas.Select("descripcion = 'CAJA 1 TIENDA DEMO'")(0)("indice")
             Ctl(pantalla, "txtNumeroOperacion").EditValue = "OP-42"
             Ctl(pantalla, "cboVendedor").Codigo = "3"
-            Using t As New Timer With {.Interval = 200}
-                AddHandler t.Tick, Sub()
-                                       For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
-                                           f.Aceptar(True)
-                                       Next
-                                   End Sub
-                t.Start()
-                Ctl(pantalla, "btnGuardar").PerformClick()
-            End Using
+            Confirmando(Sub() Ctl(pantalla, "btnGuardar").PerformClick())
         End Using
         Assert.Equal(150D, CDec(Ejecutar("SELECT importe FROM deposito_garantia WHERE glosa = @g AND idpersona = 15", "@g", glosa)))
     End Sub

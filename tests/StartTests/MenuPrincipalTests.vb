@@ -46,23 +46,14 @@ Public Class MenuPrincipalTests
     Public Sub UnaTomaDeInventarioSeEligeDeLaListaYLaPantallaLaCarga()
         Ejecutar("INSERT INTO toma_inventario (codigo_inventario, codigo_almacen, fecha, glosa, codigo_estado) VALUES (9901, '7', @f, 'CONTEO MENU', '01')", "@f", Now.Date)
         Try
-            Dim reloj As New Timer With {.Interval = 300}
-            AddHandler reloj.Tick,
-                Sub()
-                    Dim lista = Application.OpenForms.OfType(Of DevExpress.XtraEditors.XtraForm).FirstOrDefault(Function(f) f.Modal)
-                    If lista Is Nothing Then Return
-                    reloj.Stop()
-                    Dim vista As Object = lista.Controls.OfType(Of DevExpress.XtraGrid.GridControl).Single().MainView
-                    For i = 0 To vista.RowCount - 1
-                        If CInt(vista.GetDataRow(i)("id_registro")) = 9901 Then vista.FocusedRowHandle = i
-                    Next
-                    lista.Controls.OfType(Of FlowLayoutPanel).Single().Controls.OfType(Of DevExpress.XtraEditors.SimpleButton).Single(Function(b) b.Text = "Aceptar").PerformClick()
-                End Sub
-            reloj.Start()
             Using principal As New Principal
                 principal.Show()
-                Dim toma As InventarioEdit = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "InventarioEdit"))
-                reloj.Dispose()
+                Dim toma As InventarioEdit = AbrirEligiendo(principal, "InventarioEdit", "Aceptar",
+                    Sub(vista)
+                        For i = 0 To vista.RowCount - 1
+                            If CInt(vista.GetDataRow(i)("id_registro")) = 9901 Then vista.FocusedRowHandle = i
+                        Next
+                    End Sub)
                 Assert.Equal(9901, toma.Id_Registro)
                 Assert.Equal(7, toma.Codigo_Almacen)
             End Using
@@ -84,6 +75,10 @@ Public Class MenuPrincipalTests
                 CObj(pantalla.Controls.Find("txtPrioridad", True).Single()).EditValue = 3
                 pantalla.Grabar()
             End Using
+            ' its notice is closed, as the user would, so that it is not left over the next screen
+            For Each aviso In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = "Nuevo Registro").ToList()
+                aviso.Close()
+            Next
             Assert.Equal(1, ReposicionesLocal_BL.Listar_Todos("a.local = '" & local & "' AND a.prioridad = 3 AND a.idalmacen = 1").Rows.Count)
         Finally
             Ejecutar("DELETE FROM reposicion_local WHERE local = @l", "@l", local)
@@ -94,24 +89,31 @@ Public Class MenuPrincipalTests
     ''' has its warehouses to choose.</summary>
     <Fact>
     Public Sub UnSaldoInicialNuevoSeAbreJuntoALaAperturaConSusAlmacenes()
-        Dim reloj As New Timer With {.Interval = 300}
-        AddHandler reloj.Tick,
-            Sub()
-                Dim lista = Application.OpenForms.OfType(Of DevExpress.XtraEditors.XtraForm).FirstOrDefault(Function(f) f.Modal)
-                If lista Is Nothing Then Return
-                reloj.Stop()
-                lista.Controls.OfType(Of FlowLayoutPanel).Single().Controls.OfType(Of DevExpress.XtraEditors.SimpleButton).Single(Function(b) b.Text = "Nuevo").PerformClick()
-            End Sub
-        reloj.Start()
         Using principal As New Principal
             principal.Show()
             principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "AperturarSaldosIniciales"))
-            Dim saldo As Form = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "SaldosInicialesEdit"))
-            reloj.Dispose()
+            Dim saldo As Form = AbrirEligiendo(principal, "SaldosInicialesEdit", "Nuevo")
             Assert.Contains(saldo, principal.MdiChildren)
             Assert.NotNull(CObj(saldo.Controls.Find("cbAlmacen", True).Single()).Properties.DataSource)
         End Using
     End Sub
+
+    ''' <summary>Opens the screen of the menu row of the form, answering the list it asks for (Principal.Elegir): the action on the list's
+    ''' grid view, then the button.</summary>
+    Private Function AbrirEligiendo(principal As Principal, formulario As String, boton As String, Optional elegir As Action(Of Object) = Nothing) As Form
+        Using reloj As New Timer With {.Interval = 300}
+            AddHandler reloj.Tick,
+                Sub()
+                    Dim lista = Application.OpenForms.OfType(Of DevExpress.XtraEditors.XtraForm).FirstOrDefault(Function(f) f.Modal)
+                    If lista Is Nothing Then Return
+                    reloj.Stop()
+                    elegir?.Invoke(lista.Controls.OfType(Of DevExpress.XtraGrid.GridControl).Single().MainView)
+                    lista.Controls.OfType(Of FlowLayoutPanel).Single().Controls.OfType(Of DevExpress.XtraEditors.SimpleButton).Single(Function(b) b.Text = boton).PerformClick()
+                End Sub
+            reloj.Start()
+            Return principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = formulario))
+        End Using
+    End Function
 
     ''' <summary>Runs the statement on the program's connection; values come in name/value pairs.</summary>
     Private Sub Ejecutar(sql As String, ParamArray valores() As Object)
