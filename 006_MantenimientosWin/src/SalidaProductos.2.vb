@@ -50,6 +50,9 @@ Partial Public Class SalidaProductos
 
     Private Sub busGeneral_Actualizado(ByVal Valor As String) Handles busGeneral.Actualizado
         If busGeneral.Codigo <> "" Then busProducto(busGeneral.Codigo)
+        ' The finder is left empty and focused for the next scan, as Ingreso de Mercadería leaves it.
+        busGeneral.Codigo = Nothing
+        busGeneral.Focus()
     End Sub
 
     Private Sub Tran_SalidaProductos_Shown(sender As System.Object, e As System.EventArgs) Handles Me.Shown

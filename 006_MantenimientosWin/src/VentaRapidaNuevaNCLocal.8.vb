@@ -82,10 +82,9 @@ Partial Public Class VentaRapidaNuevaNCLocal
             objPos.TextoCentro("TELF. : " & ConfigurationManager.AppSettings("telefono_pos"))
             monitor.WriteLine(StrDup(cant_caracteres, "="))
             objPos.AgregarEspacioEnBlanco()
-            ' Val then "0000000" pads the number to seven digits, for example "123" becomes
-            ' "0000123".
-            monitor.WriteLine(("Ticket : NC " & BE.Numero_Serie & "-" & Format(Val(BE.Numero_Documento), "0000000")).PadRight(cant_caracteres))
-            objPos.TextoExtremos("N. Crédito Electrónica", total_mayor & BE.Numero_Serie & "-" & Format(Val(BE.Numero_Documento), "0000000"))
+            ' The note's own number (its series and number, as its XML carries it), for example "FC01-00000002".
+            monitor.WriteLine(("Ticket : NC " & BE.Documento).PadRight(cant_caracteres))
+            objPos.TextoExtremos("N. Crédito Electrónica", BE.Documento)
             monitor.WriteLine("Fecha  : " & BE.Fecha.Date)
             objPos.TextoExtremos("Fecha  : ", BE.Fecha.Date)
             ' If EditValue matches none of these types, no type line is printed.
@@ -266,9 +265,9 @@ Partial Public Class VentaRapidaNuevaNCLocal
             End If
 
             ' A barcode failure gets its own alert and does not stop the lines already written.
-            ' The text looks like "F001-0000123".
+            ' The text is the note's number, for example "FC01-00000123".
             Try
-                objPos.PrintCodigoBarra(total_mayor & Format(Val(BE.Numero_Serie), "000") & "-" & Format(Val(BE.Numero_Documento), "0000000"), General.Conexion)
+                objPos.PrintCodigoBarra(BE.Documento, General.Conexion)
             Catch ex As Exception
                 AlertControl1.Show(Me, "Error", ex.Message)
             End Try

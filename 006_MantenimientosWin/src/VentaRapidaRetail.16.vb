@@ -146,9 +146,9 @@ Partial Public Class VentaRapidaRetail
             Next
             gm = TextoAdicionalEnTicket
             sw.Write(gm)
-            sw.WriteLine((Abreviatura & Format(BE.Numero_Serie, "000") & "-" & Format(Val(BE.Numero_Documento), "0000000")).PadLeft(_cc - gm.Length))
-
-            Dim SerieCorrelativo As String = Abreviatura & Format(BE.Numero_Serie, "000") & "-" & Format(Val(BE.Numero_Documento), "0000000")
+            ' The document's own number (its series and number, as its XML carries it), not the document kind's abbreviation.
+            Dim SerieCorrelativo As String = BE.Documento
+            sw.WriteLine(SerieCorrelativo.PadLeft(_cc - gm.Length))
             gm = "Fecha  : "
             sw.Write(gm)
             sw.WriteLine(("" & CStr(BE.Fecha.Date) & "").PadLeft(_cc - gm.Length))

@@ -24,7 +24,7 @@ Public Class DocumentoVenta_BL
         "d.flag_consignacion, d.flag_dscto_preferencial, d.idliquidacion, COALESCE(d.codigo_unimed_sunat, 'NIU') AS codigo_unimed_sunat, d.codigogs1 AS codigoGS1, " &
         "p.codigo_padre, COALESCE(p.codigo_amarre, '') AS codigo_amarre, p.flag_no_kardex, p.flag_donacion, p.codigotemporada AS TemporadaIdItem, 0 AS TipoCompraIdItem, d.precio_unitario_real AS Precio, " &
         "CAST(0 AS numeric(18,4)) AS Oferta, d.porcentaje_descuento AS Dscto, d.porcentaje_descuento, d.porcentaje_descuento AS porc_descuento_back, CAST('N' AS varchar(1)) AS flag_dscto, " &
-        "d.costo_unitario AS costo_movimientod, d.costo_unitario AS costo_unitariod, CASE WHEN d.flag_inafecto = 'S' THEN '0' ELSE '1' END AS flag_igv, CAST(0 AS numeric(18,4)) AS stock, CAST(NULL AS numeric(18,4)) AS stock_fecha, " &
+        "d.costo_unitario AS costo_movimientod, d.costo_unitario AS costo_unitariod, CASE WHEN d.flag_inafecto = 'S' THEN '0' ELSE '1' END AS flag_igv, CAST(0 AS numeric(18,4)) AS stock, CAST(0 AS numeric(18,4)) AS stock_fecha, " &
         "CAST('NO' AS varchar(2)) AS ""En Oferta"", CAST(0 AS numeric(18,2)) AS ImporteDscto, CAST('' AS varchar(250)) AS glosa_descuento1, CAST('' AS varchar(250)) AS glosa_descuento2, " &
         "0 AS P_2X1, 0 AS P_3X1, 0 AS P_4X1, 0 AS P_3X2, 0 AS P_4X2, 0 AS P_4X3, CAST(0 AS numeric(18,2)) AS total_afecto, CAST(0 AS numeric(18,2)) AS total_inafecto, CAST(NULL AS varchar(1)) AS PrecioEditado, " &
         "CAST('' AS varchar(2)) AS PRO_2x1, CAST('' AS varchar(2)) AS PRO_3x1, CAST('' AS varchar(2)) AS PRO_3x2, CAST('' AS varchar(2)) AS PRO_4x1, " &

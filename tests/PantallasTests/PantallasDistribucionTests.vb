@@ -76,6 +76,23 @@ Public Class PantallasDistribucionTests
         Assert.Equal(antes - 1D, Saldo("1000100002"))
     End Sub
 
+    ''' <summary>Salida de Mercadería read by a scanner: each code typed into the product box (over what the box holds) and Enter adds one unit.</summary>
+    <Fact>
+    Public Sub Salida_de_mercaderia_cuenta_una_unidad_por_lectura_seguida()
+        Using pantalla As New SalidaProductos
+            pantalla.Show()
+            Dim caja = DirectCast(Ctl(pantalla, "busGeneral"), Control)
+            Dim texto = caja.Controls.Find("popTexto", True)(0).Controls.OfType(Of TextBox)().First()
+            caja.Focus()
+            For i = 1 To 3
+                texto.SelectedText = "2000100001"
+                GetType(Control).GetMethod("OnKeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(texto, {New KeyEventArgs(Keys.Enter)})
+                Application.DoEvents()
+            Next
+            Assert.Equal(3D, CDec(DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows(0)("cantidad")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Comisiones_da_la_comision_del_vendedor_por_sus_ventas_al_contado()
         Dim BE = Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10))

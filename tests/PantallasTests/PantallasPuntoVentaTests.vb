@@ -155,7 +155,7 @@ Public Class PantallasPuntoVentaTests
     End Sub
 
     ''' <summary>The credit note of a sale (VentaRapidaNuevaNCLocal opened with the sale): the customer's panel, its lines and the four kinds
-    ''' of note; Imprimir records the note against the sale.</summary>
+    ''' of note; a quantity refused, then a valid one; Imprimir records the note against the sale.</summary>
     <Fact>
     Public Sub Nota_de_credito_de_una_venta_muestra_sus_lineas_y_se_graba()
         Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
@@ -169,7 +169,10 @@ Public Class PantallasPuntoVentaTests
             Assert.Equal(Venta.Producto, lineas.Rows(0)("codigo_producto"))
             Dim vista = Ctl(pantalla, "GridView2")
             vista.FocusedRowHandle = 0
+            ' A quantity above the balance is refused; the valid one typed after it is valued.
+            vista.SetFocusedRowCellValue("cantidad", 2)
             vista.SetFocusedRowCellValue("cantidad", 1)
+            Assert.Equal(59D, CDec(lineas.Rows(0)("importe_total")))
             ' The kind of document is asked in a dialog: the electronic credit note.
             Using t As New Timer With {.Interval = 200}
                 AddHandler t.Tick, Sub()
@@ -182,6 +185,10 @@ Public Class PantallasPuntoVentaTests
             End Using
         End Using
         Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion_referencia = @id AND flag_notacredito = 'S'", "@id", id)))
+        ' Its ticket carries the note's own number.
+        Dim documento = CStr(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion_referencia = @id", "@id", id))
+        Dim ticket = New DirectoryInfo(ConfigurationManager.AppSettings("ruta_impresion_pos")).GetFiles("ticket_*.prn").OrderBy(Function(f) f.LastWriteTime).Last()
+        Assert.Contains(documento, File.ReadAllText(ticket.FullName))
         ' The sale's line keeps what was returned, so it can't be returned twice.
         Assert.Equal(1D, CDec(Ejecutar("SELECT cantidad_devuelta FROM detalle_documento WHERE idtransaccion = @id", "@id", id)))
     End Sub
@@ -230,6 +237,25 @@ Public Class PantallasPuntoVentaTests
             Assert.Equal(CDec(linea("importe_total")), CDec(linea("cantidad")) * CDec(linea("precio_unitario")))
             Assert.True(CDec(linea("importe_impuesto")) > 0)
         End Using
+    End Sub
+
+    ''' <summary>The quick sale's ticket (VentaRapidaRetail.Imprimir_Ticket in the electronic demo store) carries the sale's own number, the one
+    ''' its XML and the database give, not the document kind's abbreviation.</summary>
+    <Fact>
+    Public Sub Ticket_de_venta_rapida_lleva_el_numero_del_documento()
+        Dim BE = Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59))
+        BE.Codigo_Documento = "068"
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            BE.Idtransaccion = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+            GetType(VentaRapidaRetail).GetField("BE", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(pantalla, BE)
+            pantalla.Imprimir_Ticket(CStr(BE.Idtransaccion), True)
+        End Using
+        Assert.Equal(BE.Documento, CStr(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion = @id", "@id", BE.Idtransaccion)))
+        Dim ticket = Directory.GetFiles(Path.Combine(ConfigurationManager.AppSettings("ruta_impresion_pos"), "impresora"), BE.Documento & "_*.txt").Single()
+        Assert.Contains(" " & BE.Documento, File.ReadAllText(ticket))
     End Sub
 
     ''' <summary>The sale's stock movement (VentaRapidaRetail.Grabar_Kardex) is the one the register's settings name, and it is an exit.</summary>
