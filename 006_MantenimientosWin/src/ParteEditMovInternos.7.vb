@@ -104,7 +104,8 @@ Partial Public Class ParteEditMovInternos
             ' there becomes 0.
             BE.Codigo_punto_emision = IIf(IsDBNull(cboSucursal.Tabla.Rows(0)!codigo_punto_emision), 0, cboSucursal.Tabla.Rows(0)!codigo_punto_emision)
         End If
-        If General.CredencialSistema = 111 Then
+        ' The box holds an order (OD) for this credential, or where the itinerant movement made it the OD finder.
+        If General.CredencialSistema = 111 OrElse cboGeneral.TipoBusqueda = General.eBusqueda_Nuevo.OrdenDespacho Then
             BE.Iddistribucion = IIf(cboGeneral.Codigo = "", 0, cboGeneral.Codigo)
         End If
         BE.Codigo_Documento_Factura = busDocumentoFactura.Codigo

@@ -116,9 +116,30 @@ Public Class PantallasDistribucionTests
     Public Sub Analisis_de_distribucion_lista_las_guias_de_las_ordenes()
         Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA ANALISIS"})
         OrdenDistribucion_BL.activarOD(od)
-        ' The guide carries its order (as Mov. Internos saves it, with the OD picked).
-        Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 2, .IdMovimiento = 2, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .IdPersona = 15, .Iddistribucion = CStr(od),
-            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Cantidad = 4}})}, Nothing, Nothing, Nothing, Nothing)
+        ' The guide carries its order: Mov. Internos with the itinerant exit (41), the OD picked in its box, 4 units picked in its product list.
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of ProductosInvetarios).Where(Function(x) x.Visible).ToList()
+                                       Dim tb = TryCast(Ctl(f, "gcProductos").DataSource, DataTable)
+                                       If tb Is Nothing OrElse tb.Select("codigo_producto = '1000100002'").Length = 0 Then Ctl(f, "btnBuscar").PerformClick() : Continue For
+                                       tb.Select("codigo_producto = '1000100002'")(0)("ok") = True
+                                       tb.Select("codigo_producto = '1000100002'")(0)("cantidad") = 4D
+                                       Ctl(f, "btnGrabar").PerformClick()
+                                   Next
+                                   For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                       f.Aceptar(True)
+                                   Next
+                               End Sub
+            t.Start()
+            Using pantalla As New ParteEditMovInternos With {.IdRegistro = 0, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 1}
+                pantalla.Show()
+                Ctl(pantalla, "cbMovimiento").EditValue = 41
+                Ctl(pantalla, "cboGeneral").Codigo = CStr(od)
+                Ctl(pantalla, "btnNuevo").PerformClick()
+                pantalla.Grabar()
+            End Using
+        End Using
+        Assert.Equal(CStr(od), CStr(Ejecutar("SELECT iddistribucion FROM kardex WHERE iddistribucion = @od AND idmovimiento = 41", "@od", CStr(od))))
         Using pantalla As New AnalisisDistribucion
             pantalla.Show()
             pantalla.hilo_inicio()
