@@ -77,4 +77,8 @@ CREATE TABLE IF NOT EXISTS mb_demo.ticket_recaudacion_detalle (
 -- The loyalty card of the demo customer PEREZ GOMEZ JUAN (persona 3).
 INSERT INTO mb_demo.puntos_tarjeta (idtarjeta, numero_tarjeta, idpersona, idtipotarjeta, dni, nombre) OVERRIDING SYSTEM VALUE
     VALUES (1, '7000000001', 3, 2, '12345678', 'PEREZ GOMEZ JUAN') ON CONFLICT DO NOTHING;
+-- and of the demo customer CLIENTE DEMO S.A.C. (persona 15), whom the quick sale's customer finder lists (cards are issued by a screen
+-- whose Nuevo the program hides)
+INSERT INTO mb_demo.puntos_tarjeta (idtarjeta, numero_tarjeta, idpersona, idtipotarjeta, dni, nombre) OVERRIDING SYSTEM VALUE
+    VALUES (2, '7000000015', 15, 2, '20601234565', 'CLIENTE DEMO S.A.C.') ON CONFLICT DO NOTHING;
 SELECT setval(pg_get_serial_sequence('mb_demo.puntos_tarjeta', 'idtarjeta'), 10);

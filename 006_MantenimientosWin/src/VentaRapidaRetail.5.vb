@@ -231,9 +231,10 @@ Partial Public Class VentaRapidaRetail
         Dim S_Total_Soles_SD As Decimal = 0
 
         Dim D_Total_Dolares_SD As Decimal = 0
-        ' This total is built from the row sums minus the discount amount. It ignores points and
-        ' vouchers.
+        ' This total is built from the row sums minus the discount amount and, when paying with points, the points applied (the
+        ' total the sale saves and charges: its points are part of its discount). It ignores vouchers.
         S_Total_Soles_SD = (T_Afecto + Impuesto + T_Inafecto) - txtDsctoPrecio.EditValue
+        If System.Configuration.ConfigurationManager.AppSettings("flag_pago_puntos") = "S" Then S_Total_Soles_SD -= Val(txtPuntosAplicados.EditValue)
         ' Val yields 0 for a missing or non-numeric rate. The foreign total is then 0 rather than
         ' a division by zero.
         If Val(System.Configuration.ConfigurationManager.AppSettings("tipo_cambio_pos")) > 0 Then

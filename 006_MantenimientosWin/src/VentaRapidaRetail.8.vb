@@ -387,6 +387,8 @@ Partial Public Class VentaRapidaRetail
         GridView2.RefreshData()
         GridView2.BestFitColumns()
 
+        ' The customer's loyalty card and its points balance, with which the sale can be paid in part.
+        buscarTarjetaPuntosCliente()
 
         Validar_Panel_Producto(False, 0)
     End Sub

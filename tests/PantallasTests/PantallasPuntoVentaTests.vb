@@ -258,6 +258,43 @@ Public Class PantallasPuntoVentaTests
         Assert.Contains(" " & BE.Documento, File.ReadAllText(ticket))
     End Sub
 
+    ''' <summary>Paying with points (setting flag_pago_puntos S): the customer picked in the quick sale brings its card's balance, points are applied
+    ''' and the total the sale charges (S_Total, as Cobrar hands it to the payment dialog) is net of them. The card of the demo customer 15 first earns
+    ''' points on a sale (as Grabar_Documento_Venta saves it).</summary>
+    <Fact>
+    Public Sub Venta_rapida_paga_parte_con_los_puntos_del_cliente()
+        Dim ganada = Venta.Nueva(100, Today, "0001", Venta.Pago("001", "01", 100))
+        ganada.Idpersona = 15 : ganada.Puntos_ganados = 10
+        TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(ganada, Nothing, Nothing, Puntos:=New Puntos_Chic_BE With {.idtarjeta = 2, .porcentaje = "0.05"})
+        Dim saldo = CDec(New TelviZo.BusinessLogic.Puntos_BL().saldoPorTarjeta(2, "T").Rows(0)("puntos_disponibles"))
+        ConfigurationManager.AppSettings.Set("flag_pago_puntos", "S")
+        Try
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of MensajeSimple).ToList()
+                                           f.Close()
+                                       Next
+                                   End Sub
+                t.Start()
+                Using principal As New Principal
+                    principal.Show()
+                    Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+                    Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                    Ctl(pantalla, "btnCliente").Checked = True
+                    Ctl(pantalla, "busGeneral").Codigo = "15"
+                    Assert.Equal(saldo, CDec(Ctl(pantalla, "txtPuntosDisponibles").EditValue))
+                    Dim aplicados = CDec(Ctl(pantalla, "txtPuntosAplicados").EditValue)
+                    Assert.True(aplicados > 0)
+                    pantalla.Actualizar_Labels()
+                    Dim bruto = CDec(CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Compute("SUM(importe_total)", ""))
+                    Assert.Equal(bruto - aplicados, CDec(GetType(VentaRapidaRetail).GetField("S_Total", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pantalla)))
+                End Using
+            End Using
+        Finally
+            ConfigurationManager.AppSettings.Set("flag_pago_puntos", "N")
+        End Try
+    End Sub
+
     ''' <summary>The sale's stock movement (VentaRapidaRetail.Grabar_Kardex) is the one the register's settings name, and it is an exit.</summary>
     <Fact>
     Public Sub Venta_saca_del_stock_con_el_movimiento_de_la_configuracion()
