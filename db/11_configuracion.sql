@@ -199,7 +199,7 @@ INSERT INTO mb_demo.tipo_identidad (tipo_identidad, identidad, abreviado, flag_v
 
 INSERT INTO mb_demo.tipo_persona (tipo_persona, descripcion) VALUES (1, 'CLIENTE'), (2, 'PROVEEDOR'), (3, 'TRABAJADOR'), (5, 'TERCERO');
 INSERT INTO mb_demo.tipo_cuenta (tipo_cuenta, descripcion) VALUES ('01', 'AHORROS'), ('02', 'CORRIENTE'), ('03', 'CTS'), ('04', 'DETRACCIONES');
-INSERT INTO mb_demo.tipo_calculo (codigo, descripcion) VALUES ('01', 'GRAVADO'), ('02', 'NO GRAVADO'), ('03', 'GRAVADO Y NO GRAVADO');
+INSERT INTO mb_demo.tipo_calculo (codigo, descripcion) VALUES ('1', 'POR IMPUESTO'), ('2', 'POR IMPORTE'), ('3', 'POR CANTIDAD Y PRECIO');
 INSERT INTO mb_demo.tipo_plantilla (idtipo, tipo_plantilla) VALUES (1, 'DOCUMENTOS DE VENTA'), (2, 'DOCUMENTOS DE ALMACEN'), (3, 'CORREO');
 INSERT INTO mb_demo.gestor_correos (idgestor, gestor, email) VALUES (1, 'SISTEMA', 'sistema@localhost');
 

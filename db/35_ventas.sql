@@ -170,6 +170,8 @@ CREATE TABLE IF NOT EXISTS mb_demo.sri_autorizacion (
     fecha_inicio timestamp, fecha_caducidad timestamp, numero_inicial int, numero_final int, codigo_estado varchar(2) DEFAULT '01');
 INSERT INTO mb_demo.sri_autorizacion (idempresa, codigo_documento, numero_serie, autorizacion, fecha_inicio, fecha_caducidad, numero_inicial, numero_final)
     VALUES (1, '001', 1, '1122334455', '2026-01-01', '2027-12-31', 1, 99999), (1, '003', 1, '1122334456', '2026-01-01', '2027-12-31', 1, 99999);
+-- The emission point the authorisation is given for (Man_SRI_Autorizacion_Edit).
+ALTER TABLE mb_demo.sri_autorizacion ADD COLUMN IF NOT EXISTS punto_emision int DEFAULT 1;
 
 -- The Ecuador sale's SRI authorisation, establishment and emission point (Tran_Documento_Venta_Ecuador_Edit reopens the sale by them).
 ALTER TABLE mb_demo.cabecera_documento ADD COLUMN IF NOT EXISTS autorizacion varchar(50), ADD COLUMN IF NOT EXISTS numero_establecimiento int, ADD COLUMN IF NOT EXISTS numero_punto_emision int;

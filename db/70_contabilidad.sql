@@ -224,6 +224,13 @@ INSERT INTO mb_demo.cuenta_automatica_detalle (idcuentaauto, idplancontable, cue
     ('VENTA DE GIFT CARD ME', '4969'), ('LETRAS POR COBRAR MN', '1231'), ('LETRAS POR COBRAR ME', '1231')) AS c(n, cuenta) ON c.n = a.cuenta_automatica
     CROSS JOIN (SELECT DISTINCT idplancontable FROM mb_demo.plan_contable) p ON CONFLICT DO NOTHING;
 
+-- The cash a collection of a credit sale receives (ContabilizarVentasCredito) and the tickets' receivable (ContabilizarVentas).
+INSERT INTO mb_demo.cuenta_automatica (cuenta_automatica) SELECT n FROM (VALUES ('TICKETS EN SOLES'), ('TICKETS EN DOLARES')) AS a(n)
+    WHERE NOT EXISTS (SELECT 1 FROM mb_demo.cuenta_automatica c WHERE c.cuenta_automatica = a.n);
+INSERT INTO mb_demo.cuenta_automatica_detalle (idcuentaauto, idplancontable, cuenta)
+    SELECT a.idcuentaauto, p.idplancontable, '1011' FROM mb_demo.cuenta_automatica a CROSS JOIN (SELECT DISTINCT idplancontable FROM mb_demo.plan_contable) p
+    WHERE a.cuenta_automatica IN ('TICKETS EN SOLES', 'TICKETS EN DOLARES') ON CONFLICT DO NOTHING;
+
 -- Compensations settle collections of sales documents too; the payables screens filter out blocked persons.
 ALTER TABLE mb_demo.movimiento_documento ADD COLUMN IF NOT EXISTS idcompensacion int DEFAULT 0;
 ALTER TABLE mb_demo.persona ADD COLUMN IF NOT EXISTS flag_bloqueo varchar(1) DEFAULT 'N';

@@ -127,6 +127,8 @@ Public Class Principal
                 Return Elegir(pantalla, Busqueda.CentrosCosto, False)
             Case "Tran_Cuenta_Partida_Concepto"
                 pantalla.Anio = Now.Year
+            Case "Tran_Documento_Recepcion_Compra_No_Registrado"
+                pantalla.IGV = Parametro_BL.Obtener_Variable(Now.Year, Now.Month, "tasa_igv")
             Case "VentaTortevexDet"
                 pantalla.fecha = Now.ToShortDateString()
                 pantalla.idsucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))

@@ -954,6 +954,7 @@ Partial Class Registrado
         Me.busProveedor.Size = New System.Drawing.Size(355, 22)
         Me.busProveedor.TabIndex = 0
         Me.busProveedor.Tabla = Nothing
+        Me.busProveedor.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Entidad_Comercial
         '
         'LabelControl13
         '

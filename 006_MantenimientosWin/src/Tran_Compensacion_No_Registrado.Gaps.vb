@@ -41,7 +41,8 @@ Partial Public Class Tran_Compensacion_No_Registrado
         _BE.Codigo_Documento = busDocumento.Codigo & ""
         _BE.Documento = txtDocumento.EditValue
         _BE.Doc = busDocumento.Descripcion
-        _BE.Importe = Math.Abs(CDec(txtImporte.EditValue))
+        ' A Haber line counts against the Debe lines (Tran_Compensacion_Edit adds the amounts as they come).
+        _BE.Importe = Math.Abs(CDec(txtImporte.EditValue)) * If(rgDebeHaber.EditValue = "H", -1, 1)
         _BE.Adelanto = chAdelanto.EditValue
         _BE.DH = rgDebeHaber.EditValue
         _BE.IdAnexo = Val(busAnexo.Codigo)

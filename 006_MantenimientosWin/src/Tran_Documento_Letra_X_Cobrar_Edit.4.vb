@@ -61,7 +61,11 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                 busAuxiliar.Codigo = BE.IdPersona
 
                 TB = Credito_BL.Listar_Todos_Detalles(_Id_Registro)
-                TB_Cuota = Credito_BL.Listar_Todos_Cuotas(_Id_Registro)
+                ' The frequency is kept in the letters: the first falls that many days after the credit. It is set
+                ' before the letters are taken in and counted (the count asks for it, and a count below theirs drops some).
+                Dim Cuotas As DataTable = Credito_BL.Listar_Todos_Cuotas(_Id_Registro)
+                If Cuotas.Rows.Count > 0 Then spFrecuencia.EditValue = Cuotas.Rows(0)("dias")
+                TB_Cuota = Cuotas
                 ' The instalment count follows the loaded instalment rows.
                 spCuota.EditValue = TB_Cuota.Rows.Count
 

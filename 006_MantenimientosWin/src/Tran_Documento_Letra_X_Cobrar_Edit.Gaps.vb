@@ -52,7 +52,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                     row("codigo_moneda") = cbMoneda.EditValue
                     row("centro_costo") = frm.BE.Centro_Costo
                     row("dh") = frm.BE.DH
-                    row("importe") = frm.BE.Importe
+                    row("importe") = Math.Abs(frm.BE.Importe)
                     row("no_registrado") = "S"
                     row("tipo_cambio_original") = txtTipoCambio.EditValue
                     row("adelanto") = frm.BE.Adelanto
@@ -118,7 +118,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                 row("codigo_moneda") = cbMoneda.EditValue
                 row("centro_costo") = frm.BE.Centro_Costo
                 row("dh") = frm.BE.DH
-                row("importe") = frm.BE.Importe
+                row("importe") = Math.Abs(frm.BE.Importe)
                 row("no_registrado") = "S"
                 row("tipo_cambio_original") = txtTipoCambio.EditValue
                 row("adelanto") = frm.BE.Adelanto

@@ -1,5 +1,6 @@
 Imports System.Configuration
 Imports TelviZo.BusinessEntities
+Imports TelviZo.BusinessEntities.General
 Imports TelviZo.BusinessLogic
 ' Inicio, Validar_Cabecera and Actualizar_Labels that this screen calls, in the manner of
 ' Tran_Documento_Recepcion_Honorario_Edit (same document, other fields).
@@ -9,6 +10,9 @@ Partial Public Class Tran_Documento_Recepcion_Compra_Edit
         Try
             cbMoneda.Properties.DataSource = Varios_BL.ListaCBMonedas("", "")
             cbIGV.Properties.DataSource = Parametro_BL.Lista_CB_Tasa_IGV()
+            cbFormaPago.Properties.DataSource = FormaPagoBL.listarTodos()
+            lbProyecto.Visible = ConfigurationManager.AppSettings("flag_requiere_proyecto") = "S"
+            busProyecto.Visible = lbProyecto.Visible
             If _Id_Registro = 0 Then
                 cbMoneda.EditValue = "01"
                 deFechaEmision.EditValue = Now
@@ -48,6 +52,11 @@ Partial Public Class Tran_Documento_Recepcion_Compra_Edit
                 If BE.Flag_Procesado = "S" Then Me.Text &= " - Procesado"
                 If BE.Flag_Rechazado = "S" Then Me.Text &= " - Rechazado"
                 If BE.Flag_Anulado = "S" Or BE.Flag_Procesado = "S" Or BE.Flag_Cancelado = "S" Then btnGrabar.Enabled = False
+                ' Received from a payment schedule (306), a scheduled document still open is processed or rejected here.
+                If _Codigo_Programacion > 0 And BE.Flag_Programado = "S" And BE.Flag_Anulado <> "S" And BE.Flag_Procesado <> "S" And BE.Flag_Cancelado <> "S" And BE.Flag_Rechazado <> "S" Then
+                    btnProcesar.Visible = UsuarioBL.EsAccesible(ePrograma.Documento_Recepcion_Programado, eTipoAcceso.Procesar)
+                    btnRechazar.Visible = UsuarioBL.EsAccesible(ePrograma.Documento_Recepcion_Programado, eTipoAcceso.Rechazar)
+                End If
             End If
             TB = Documento_Recepcion_BL.Listar_Todos_Detalles(_Id_Registro)
             GridControl1.DataSource = TB

@@ -25,6 +25,8 @@ Public Class Asiento_BL
                 Dim moneda = CStr(Valor(r, "codigo_moneda", BE.Codigo_Moneda))
                 Dim d = Linea(Vou, moneda, Math.Abs(CDec(Valor(r, "importe", 0))), CStr(Valor(r, "dh", "H")), CDec(Valor(r, "tipo_cambio", tc)))
                 d.Cuenta = CStr(Valor(r, "cuenta", "")).Trim()
+                ' A sales document picked into the credit carries no account: it leaves the receivables of its currency.
+                If d.Cuenta = "" Then d.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica(If(moneda = "01", "FACTURAS POR COBRAR MN", "FACTURAS POR COBRAR ME"), BE.Fecha.Year)
                 d.Codigo_Documento = CStr(Valor(r, "codigo_documento", "")) : d.Documento = CStr(Valor(r, "documento", ""))
                 d.Centro_Costo = CStr(Valor(r, "centro_costo", "")) : d.Partida = CStr(Valor(r, "partida", ""))
                 d.Codigo_Concepto = CInt(Valor(r, "codigo_concepto", 0)) : d.IdAnexo = CInt(Valor(r, "idanexo", 0))

@@ -61,7 +61,7 @@ Public Class Compensacion_BL
             If BE_Vou.Fecha.Year < 1753 Then BE_Vou.Fecha = BE.Fecha
             BE_Vou.IdCompensacion = BE.IdCompensacion
             BE_Vou.IdVoucher = BE.IdVoucher
-            idv = Voucher_BL.Grabar(l, BE_Vou)
+            idv = Voucher_BL.Grabar(l, Lados(BE_Vou))
         End If
         If idv > 0 Then
             BE.IdVoucher = idv
@@ -131,6 +131,14 @@ Public Class Compensacion_BL
         End Using
     End Function
 
+    ''' <summary>The screen's lines carry the sign of their side (a Haber line or a credit note is negative); the voucher's side is their D/H.</summary>
+    Private Shared Function Lados(ByVal BE_Vou As Voucher_BE) As Voucher_BE
+        For Each d In If(BE_Vou.Detalles, New List(Of Voucher_BE.DetalleBE))
+            d.Importe_Soles = Math.Abs(d.Importe_Soles) : d.Importe_Dolares = Math.Abs(d.Importe_Dolares)
+        Next
+        Return BE_Vou
+    End Function
+
     ''' <summary>Records the voucher of an active compensation that has none (annulled ones, estado 05, are skipped).</summary>
     Public Shared Function Contabiliza(ByVal IdCompensacion As Object, ByVal IdAuditoria As Object, ByVal BE_Vou As Voucher_BE, ByVal Codigo_Estado As Object) As Boolean
         If CStr(If(Codigo_Estado, "")) = "05" OrElse BE_Vou Is Nothing Then Return False
@@ -138,7 +146,7 @@ Public Class Compensacion_BL
             If String.IsNullOrEmpty(BE_Vou.Codigo_Libro) Then BE_Vou.Codigo_Libro = ConfigurationManager.AppSettings("codigo_libro_compensacion")
             BE_Vou.IdVoucher = 0
             BE_Vou.IdCompensacion = CInt(Val(If(IdCompensacion, 0)))
-            Dim idv = Voucher_BL.Grabar(l, BE_Vou)
+            Dim idv = Voucher_BL.Grabar(l, Lados(BE_Vou))
             If idv = 0 Then Return False
             Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0))), "CONTABILIZACION")
             l.Ejecutar("UPDATE compensacion SET idvoucher = @v, flag_contabilizado = 'S', anio_contable = @a, mes_contable = @m, libro_contable = @lib, idauditoria = @aud WHERE idcompensacion = @id",

@@ -92,6 +92,12 @@ Public Class Documento_Caja_BL
                 sec += 1 : m.Secuencia_Movimiento = sec
             Next
             DocumentoVenta_BL.GrabarMovimientos(l, BE, Nothing, id)
+            ' The payments (but the credit form 017) are the document's collections where its receivables, cancellation and posting read them too.
+            l.Ejecutar("INSERT INTO movimiento_documento (idtransaccion, movimiento, fecha, fecha_cobranza, codigo_forma_pagoventa, codigo_moneda, importe, importe_mn, importe_me, " &
+                       "tipo_cambio, flag_contabilizado, codigo_estado) SELECT y.idtransaccion, (SELECT COALESCE(MAX(m.movimiento), 0) FROM movimiento_documento m WHERE m.idtransaccion = @id) + " &
+                       "ROW_NUMBER() OVER (ORDER BY y.secuencia_movimiento), y.fecha, y.fecha, y.codigo_forma_pagoventa, y.codigo_moneda, y.importe_total, y.importe_mn, y.importe_me, y.tipo_cambio, " &
+                       "'N', '01' FROM movimiento_caja_venta y WHERE y.idtransaccion = @id AND y.secuencia_movimiento > @sec AND y.codigo_forma_pagoventa <> '017'",
+                       "@id", id, "@sec", BE.Movimientos(0).Secuencia_Movimiento - 1)
             Saldar(l, id)
             If BE_Mov_CajaVenta IsNot Nothing AndAlso BE_Mov_CajaVenta.Grabar Then
                 l.Ejecutar("INSERT INTO movimiento_caja (codigo_banco, cuenta_banco, fecha, glosa, codigo_moneda, codigo_tipo_movimientocaja, codigo_movimiento_caja, tipo_cambio, " &

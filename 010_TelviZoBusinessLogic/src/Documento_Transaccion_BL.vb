@@ -10,7 +10,7 @@ Public Class Documento_Transaccion_BL
     Friend Const Cartera As String = "SELECT *, importe_total_soles AS importe_neto_cobrar_soles, importe_total_dolares AS importe_neto_cobrar_dolares, " &
         "importe_acuenta_soles AS importe_a_cuenta_total_soles, importe_acuenta_dolares AS importe_a_cuenta_total_dolares, saldo_total_soles AS importe_saldo_total_soles, " &
         "saldo_total_dolares AS importe_saldo_total_dolares FROM (SELECT a.idtransaccion, a.codigo_documento, c.abreviado AS abreviado, a.numero_serie, a.numero_documento, " &
-        "a.documento, a.documento AS doc, a.documento AS comprobante, a.fecha_documento, a.fecha_documento AS fecha, a.fecha_documento AS fecha_emision, a.fecha_vencimiento, " &
+        "a.documento, a.documento AS doc, (SELECT " & Voucher_BL.Comprobante & " FROM voucher v WHERE v.idvoucher = a.idvoucher) AS comprobante, a.fecha_documento, a.fecha_documento AS fecha, a.fecha_documento AS fecha_emision, a.fecha_vencimiento, " &
         "a.fecha_vencimiento AS vencimiento, CAST(CURRENT_DATE - CAST(a.fecha_vencimiento AS date) AS int) AS dias_vence, a.fecha_creacion, a.idpersona, a.idpersona AS codigo_cliente, COALESCE(NULLIF(a.tipo_persona, 0), 1) AS tipo_persona, " &
         "a.idproyecto, (SELECT pr.proyecto FROM proyecto pr WHERE pr.idproyecto = a.idproyecto) AS proyecto, " &
         "b.persona, b.persona AS nombre_cliente, b.nombre_comercial, b.numero_identidad, b.direccion_entrega, b.distrito, b.ubigeo, b.ubigeo AS codigo_ubigeo, " &
@@ -70,7 +70,7 @@ Public Class Documento_Transaccion_BL
         ' With what its list (ContabilizarVentasCredito) shows: the document, its person, currency and branch's cost centre, and the unticked mark.
         Dim lista = Movimientos.Replace("SELECT a.idtransaccion,", "SELECT c.abreviado || ' ' || h.documento AS doc, p.persona, p.numero_identidad, h.fecha_documento, " &
             "h.fecha_documento AS fecha_venta, mo.abreviado AS mon, a.importe AS importe_total, a.importe_mn AS importe_total_soles, a.importe_me AS importe_total_dolares, " &
-            "s.centro_costo, 'N' AS ok, a.idtransaccion,").Replace(" WHERE a.codigo_estado <> '05'", " LEFT JOIN persona p ON p.idpersona = h.idpersona " &
+            "s.centro_costo, 'N' AS ok, (SELECT " & Voucher_BL.Comprobante & " FROM voucher v WHERE v.idvoucher = a.idvoucher_cobranza) AS comprobante_cobranza, a.idtransaccion,").Replace(" WHERE a.codigo_estado <> '05'", " LEFT JOIN persona p ON p.idpersona = h.idpersona " &
             "LEFT JOIN moneda mo ON mo.codigo_moneda = a.codigo_moneda LEFT JOIN m_sucursales s ON s.idsucursal = h.idsucursal WHERE a.codigo_estado <> '05'")
         Return Datos.Booleano(Datos.Tabla(lista & " AND h.codigo_forpag <> '001' AND h.flag_pos = 'N'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_cobranza") & Datos.Filtro(Filtro) &
                            " ORDER BY a.fecha_cobranza, a.idtransaccion", "@ini", FechaIni, "@fin", FechaFin), "ok")

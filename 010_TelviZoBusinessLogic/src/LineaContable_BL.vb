@@ -4,11 +4,12 @@ Public Class LineaContable_BL
 
     Private _TipoProducto As Integer
 
-    ''' <summary>The lines with their accounts per plan (anio, idplancontable, cuenta_*); Anio Nothing: every year; Filtro is given SQL over a.</summary>
+    ''' <summary>The lines with their accounts in the year's plans (anio, idplancontable, cuenta_*); Anio Nothing: each line once, without
+    ''' accounts (its list shows a year's accounts apart); Filtro is given SQL over a.</summary>
     Public Function traerLineasContables(ByVal Anio As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.tipo_producto, a.descripcion, a.abreviado, a.codigo_tributario, a.codigo_tributario AS codigo_tributo, a.flag_contable, a.flag_predeterminado, " &
             "a.codigo_estado, a.idauditoria, 0 AS tipo_auditoria, p.anio, c.idplancontable, c.cuenta_vta, c.cuenta_dvta, c.cuenta_dscto, c.cuenta_compra, c.cuenta_activo, " &
-            "c.cuenta_gasto, c.cuenta_costo, c.cuenta_consumo FROM linea_contable a LEFT JOIN linea_contable_cuenta c ON c.tipo_producto = a.tipo_producto " &
+            "c.cuenta_gasto, c.cuenta_costo, c.cuenta_consumo FROM linea_contable a LEFT JOIN linea_contable_cuenta c ON c.tipo_producto = a.tipo_producto AND @a <> 0 " &
             "LEFT JOIN (SELECT DISTINCT idplancontable, anio FROM plan_contable) p ON p.idplancontable = c.idplancontable " &
             "WHERE (@a = 0 OR p.anio = @a)" & Datos.Filtro(Filtro) & " ORDER BY a.tipo_producto, p.anio", "@a", CInt(Val(If(Anio, 0))))
     End Function

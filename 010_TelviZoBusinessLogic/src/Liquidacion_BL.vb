@@ -37,6 +37,8 @@ Public Class Liquidacion_BL
     Public Shared Function Nuevo(ByVal BE As Liquidacion_BE, ByVal BE_Prov As List(Of Provision_BE.MovimientoBE), ByVal BE_Vou As Voucher_BE, ByVal BE_CtaBcoMov As List(Of Movimiento_Cuenta_Banco_BE)) As Integer
         Using l As New Datos.Lote()
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "CREACION")
+            ' The screen sets no state: a new settlement is active (01), as its list shows it.
+            If String.IsNullOrEmpty(BE.Codigo_Estado) Then BE.Codigo_Estado = "01"
             BE.IdVoucher = Voucher(l, BE, BE_Vou)
             BE.IdLiquidacion = l.Insertar("INSERT INTO liquidacion (" & Campos & ", idempresa, idauditoria) VALUES (@" & Campos.Replace(", ", ", @") & ", @e, @IdAuditoria)",
                                           Datos.DeBE(BE, "@e", Datos.IdEmpresa()))

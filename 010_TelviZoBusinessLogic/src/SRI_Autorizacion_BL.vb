@@ -2,7 +2,7 @@
 Public Class SRI_Autorizacion_BL
 
     Private Const Columnas As String = "SELECT a.idautorizacion, a.idempresa, a.codigo_documento, d.documento, a.numero_serie, LPAD(CAST(a.numero_serie AS varchar(3)), 3, '0') AS establecimiento, " &
-        "'001' AS punto_emision, a.autorizacion, a.fecha_inicio, a.fecha_caducidad, a.numero_inicial AS desde, a.numero_final AS hasta, a.autorizacion AS referencia, a.codigo_estado, s.idsucursal, s.centro_costo " &
+        "LPAD(CAST(a.punto_emision AS varchar(3)), 3, '0') AS punto_emision, a.autorizacion, a.fecha_inicio, a.fecha_caducidad, a.numero_inicial AS desde, a.numero_final AS hasta, a.autorizacion AS referencia, a.codigo_estado, s.idsucursal, s.centro_costo " &
         "FROM sri_autorizacion a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento " &
         "LEFT JOIN m_sucursales s ON s.idsucursal = (SELECT MIN(x.idsucursal) FROM m_sucursales x WHERE x.idempresa = a.idempresa)"
 
@@ -19,7 +19,7 @@ Public Class SRI_Autorizacion_BL
 
     ''' <summary>One authorisation of the document (SRI_Autorizacion_Edit), Nothing when none.</summary>
     Public Shared Function Obtener(ByVal Codigo_Documento As Object, ByVal Autorizacion As Object) As SRI_Autorizacion_BE
-        Return Datos.Obtener(Of SRI_Autorizacion_BE)("SELECT a.codigo_documento, a.numero_serie AS establecimiento, 1 AS punto_emision, a.numero_inicial AS desde, " &
+        Return Datos.Obtener(Of SRI_Autorizacion_BE)("SELECT a.codigo_documento, a.numero_serie AS establecimiento, a.punto_emision, a.numero_inicial AS desde, " &
             "a.numero_final AS hasta, a.autorizacion, a.fecha_inicio AS fecha_emision, a.fecha_caducidad, a.autorizacion AS referencia FROM sri_autorizacion a " &
             "WHERE a.codigo_documento = @d AND a.autorizacion = @a", "@d", CStr(If(Codigo_Documento, "")), "@a", CStr(If(Autorizacion, "")))
     End Function
@@ -28,11 +28,11 @@ Public Class SRI_Autorizacion_BL
     Public Shared Function Grabar(ByVal BE As SRI_Autorizacion_BE, ByVal Anterior As String) As Boolean
         Dim p = Datos.DeBE(BE, "@e", Datos.IdEmpresa(), "@anterior", If(Anterior, ""))
         If String.IsNullOrEmpty(Anterior) Then
-            Return Datos.Ejecutar("INSERT INTO sri_autorizacion (idempresa, codigo_documento, numero_serie, autorizacion, fecha_inicio, fecha_caducidad, numero_inicial, numero_final) " &
-                                  "VALUES (@e, @Codigo_Documento, @Establecimiento, @Autorizacion, @Fecha_Emision, @Fecha_Caducidad, @Desde, @Hasta)", p) > 0
+            Return Datos.Ejecutar("INSERT INTO sri_autorizacion (idempresa, codigo_documento, numero_serie, autorizacion, fecha_inicio, fecha_caducidad, numero_inicial, numero_final, punto_emision) " &
+                                  "VALUES (@e, @Codigo_Documento, @Establecimiento, @Autorizacion, @Fecha_Emision, @Fecha_Caducidad, @Desde, @Hasta, @Punto_Emision)", p) > 0
         End If
         Return Datos.Ejecutar("UPDATE sri_autorizacion SET numero_serie = @Establecimiento, autorizacion = @Autorizacion, fecha_inicio = @Fecha_Emision, " &
-                              "fecha_caducidad = @Fecha_Caducidad, numero_inicial = @Desde, numero_final = @Hasta WHERE codigo_documento = @Codigo_Documento AND autorizacion = @anterior", p) > 0
+                              "fecha_caducidad = @Fecha_Caducidad, numero_inicial = @Desde, numero_final = @Hasta, punto_emision = @Punto_Emision WHERE codigo_documento = @Codigo_Documento AND autorizacion = @anterior", p) > 0
     End Function
 
 End Class

@@ -23,6 +23,9 @@ Public Class Voucher_BL
         Return Nuevo(BE)
     End Function
 
+    ''' <summary>The voucher's number as the lists show it (book-month-number), over alias v.</summary>
+    Friend Const Comprobante As String = "v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6)"
+
     Public Shared Function Actualiza(ByVal BE As Voucher_BE) As Boolean
         Using l As New Datos.Lote()
             Grabar(l, BE)

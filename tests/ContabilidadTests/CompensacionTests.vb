@@ -41,4 +41,17 @@ Public Class CompensacionTests
         Assert.Equal("CO-05-", Left(CStr(fila("comprobante")), 6))
     End Sub
 
+    <Fact>
+    Public Sub Linea_al_haber_de_la_compensacion_queda_al_haber_de_su_voucher()
+        ' The screen's lines, and so its voucher's (Grabar_Voucher), carry the sign of their side: a Haber line is negative.
+        Dim BE As New Compensacion_BE With {.Fecha = New Date(2026, 5, 21), .Glosa = "COMPENSACION BANCO", .Tipo_Cambio = 3.75D, .IdPersona = 2, .Tipo_Persona = 2,
+            .Codigo_Moneda = "01", .Por_Pagar = "S", .Por_Cobrar = "N", .Detalles = New List(Of Compensacion_BE.DetalleBE)}
+        Dim Vou As New Voucher_BE With {.Fecha = BE.Fecha, .Anio = 2026, .Mes = 5, .Glosa = BE.Glosa, .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Moneda = "S",
+            .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("4212", "D", 88.4D), VoucherTests.Linea("1041", "H", -88.4D)}}
+        Dim id = Compensacion_BL.Nuevo(BE, New List(Of Provision_BE.MovimientoBE), Vou, New List(Of Documento_Transaccion_BE.MovimientoBE))
+        Dim fila = Voucher_BL.Listar_Todos_Cabecera(2026, 5, "CO").Select("idvoucher=" & Compensacion_BL.Obtener_Cabecera(id).IdVoucher)(0)
+        Assert.Equal(88.4D, CDec(fila("haber_soles")))
+        Assert.Equal("N", fila("asiento_descuadrado"))
+    End Sub
+
 End Class

@@ -61,9 +61,55 @@ Public Class FinanzasContabilidadTests
         Dim leido = Documento_Caja_BL.ObtenerCabecera(doc.IdTransaccion)
         Assert.Equal(450D, leido.Importe_ACuenta)
         Assert.Equal("09", leido.Codigo_Estado)
+        ' The receivables (298) count the same collection.
+        Dim cartera = Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)
+        Assert.Equal(450D, CDec(cartera("importe_acuenta")))
+        Assert.Equal(2, Documento_Transaccion_BL.Listar_Todos_Movimientos(doc.IdTransaccion).Rows.Count)
         Dim pagos = Documento_Caja_BL.Listar_Todos_Movimientos(doc.IdTransaccion, Nothing, Nothing)
         Assert.Equal(150D, CDec(pagos.Select("codigo_moneda='02'")(0)("importe_mn")))
         Assert.Equal(300D, CDec(ConsultasVentasCaja_BL.Listar_Cierre_Caja("01", cuenta, 1, 1, Today, Today).Select("codigo_forma_pagoventa='995'")(0)("imp_s")))
+    End Sub
+
+    <Fact>
+    Public Sub Venta_al_credito_y_su_cobranza_se_contabilizan_con_sus_pagos_y_muestran_su_voucher()
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 50D,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
+            .Precio_Unitario = 50D, .Importe_Total = 50D}})}
+        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Dim Asiento = Function(libro As String) Voucher_BL.Nuevo(New Voucher_BE With {.Anio = Today.Year, .Mes = Today.Month, .Codigo_Libro = libro, .Fecha = Today,
+            .Glosa = "VENTA", .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Moneda = "S",
+            .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("1212", "D", 50D), VoucherTests.Linea("7011", "H", 50D)}})
+        ' Contabilizar Ventas: the list's Comprobante is the sale's voucher.
+        Dim venta = Asiento("VE")
+        Documento_Transaccion_BL.actualizaVoucher(doc.IdTransaccion, venta)
+        Assert.Equal("VE-", Left(CStr(Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("comprobante")), 3))
+        ' A collection of Ver Cancelación (298), posted by Contabilizar Ventas Crédito (319): its payments give the debit lines.
+        Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
+            .idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_forma_pagoventa = "001", .codigo_moneda = "01", .tipo_cambio = 3.75D, .importe = 12.5D,
+            .importe_mn = 12.5D, .importe_me = 3.33D}})
+        Dim cobranza = Documento_Transaccion_BL.Listar_Todos_Cabecera_Credito(Today, Today, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)
+        Dim pago = DocumentoVenta_BL.traerMovimientosPorIDCredito(doc.IdTransaccion, cobranza("fecha_cobranza")).Rows.Cast(Of DataRow).Single()
+        Assert.Equal("001", pago("codigo_forma_pagoventa"))
+        Assert.Equal(12.5D, CDec(pago("importe_total")))
+        Assert.Equal("1011", General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("TICKETS EN SOLES", Today.Year))
+        Documento_Transaccion_BL.actualizaVoucherCobranzaCredito(doc.IdTransaccion, cobranza("movimiento"), Asiento("IN"), cobranza("fecha_cobranza"))
+        Assert.Equal("IN-", Left(CStr(Documento_Transaccion_BL.Listar_Todos_Cabecera_Credito(Today, Today, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("comprobante_cobranza")), 3))
+    End Sub
+
+    <Fact>
+    Public Sub Asiento_de_letras_da_al_documento_elegido_la_cuenta_por_cobrar_de_su_moneda()
+        Dim TB = Credito_BL.Listar_Todos_Detalles(0)
+        TB.Rows.Add(TB.NewRow)
+        TB.Rows(0)("idtransaccion") = 5 : TB.Rows(0)("cuenta") = "" : TB.Rows(0)("codigo_moneda") = "02" : TB.Rows(0)("dh") = "H" : TB.Rows(0)("importe") = 10D
+        Dim Vou = Asiento_BL.Asiento_Documento_Letra_x_Cobrar(New Credito_BE With {.Fecha = New Date(2026, 9, 1), .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Glosa = "LETRAS"}, TB, Nothing)
+        Assert.Equal("1213", Vou.Detalles.Single().Cuenta)
+    End Sub
+
+    <Fact>
+    Public Sub Lineas_contables_se_listan_una_vez_cada_una()
+        Dim lineas = New LineaContable_BL().traerLineasContables(Nothing, Nothing)
+        Assert.Equal(lineas.Rows.Count, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("tipo_producto"))).Distinct().Count())
     End Sub
 
     <Fact>
@@ -137,7 +183,7 @@ Public Class FinanzasContabilidadTests
         Dim Linea = Function(c As String, dh As String) New Liquidacion_BE.DetalleBE With {.Cuenta = c, .DH = dh, .Importe = If(dh = "H", -80D, 80D), .Tipo_Cambio = 3.75D,
             .Codigo_Moneda = "01", .No_Registrado = "S", .IdPersona = 2, .Tipo_Persona = 2, .Glosa = "LIQ", .Codigo_Documento = "", .Documento = ""}
         Dim BE As New Liquidacion_BE With {.Fecha = New Date(2026, 10, 5), .Glosa = "LIQ", .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .IdPersona = 2, .Tipo_Persona = 2,
-            .Codigo_Estado = "01", .Detalles = New List(Of Liquidacion_BE.DetalleBE) From {Linea("4212", "D"), Linea("1041", "H")}}
+            .Detalles = New List(Of Liquidacion_BE.DetalleBE) From {Linea("4212", "D"), Linea("1041", "H")}}
         Dim Vou As New Voucher_BE With {.Fecha = BE.Fecha, .Anio = 2026, .Mes = 10, .Codigo_Libro = "LI", .Glosa = "LIQ", .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Moneda = "S",
             .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("4212", "D", 80D), VoucherTests.Linea("1041", "H", -80D)}}
         Dim factura = CompensacionTests.Provision("001", 80D)
@@ -151,6 +197,7 @@ Public Class FinanzasContabilidadTests
         Assert.Equal(0D, CDec(Provision_BL.Listar_Todos_Cabecera(0, 0, "a.idprovision=" & factura, False, True, False).Rows(0)("saldo_total_soles")))
         Assert.True(Vou.IdVoucher > 0)
         Assert.Equal(Vou.IdVoucher, Liquidacion_BL.Obtener_Cabecera(id).IdVoucher)
+        Assert.Equal("01", Liquidacion_BL.Obtener_Cabecera(id).Codigo_Estado)
         Dim haber = Liquidacion_BL.Listar_Todos_Detalles(id).Select("dh='H'")(0)
         Assert.Equal("N", Vou.Asiento_Descuadrado)
         Assert.Equal(-80D, CDec(haber("importe_soles")))

@@ -108,11 +108,13 @@ Public Class PantallasGTests
                 Ctl(pantalla, "txtAutorizacion").EditValue = "G-999"
                 Ctl(pantalla, "txtDesde").EditValue = 1
                 Ctl(pantalla, "txtHasta").EditValue = 50
+                Ctl(pantalla, "txtPuntoEmision").EditValue = 2
                 Ctl(pantalla, "btnGrabar").PerformClick()
             End Using
             Using pantalla As New Man_SRI_Autorizacion_Edit With {.Codigo_Documento = "001", .Id_Registro = "G-999"}
                 pantalla.Show()
                 Assert.Equal(50, CInt(Ctl(pantalla, "txtHasta").EditValue))
+                Assert.Equal(2, CInt(Ctl(pantalla, "txtPuntoEmision").EditValue))
             End Using
         Finally
             Ejecutar("DELETE FROM sri_autorizacion WHERE autorizacion = 'G-999'")

@@ -1,0 +1,90 @@
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+Imports TelviZo.BusinessLogic
+
+''' <summary>Finance screens of issue 61: the compensation's line dialog (293), a saved credit in letters (307) and its document picker,
+''' a scheduled supplier invoice received (306) and a purchase line (294), opened as their callers open them.</summary>
+Public Class PantallasFinanzasTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    ''' <summary>Compensación (293), No Registrado: a Haber line comes back negative, so it cancels a Debe line of the same amount.</summary>
+    <Fact>
+    Public Sub LineaAlHaberDeCompensacionVuelveNegativa()
+        Using dlg As New Tran_Compensacion_No_Registrado
+            dlg.Anio = 2026
+            dlg.BE.Cuenta = "1041" : dlg.BE.DH = "H" : dlg.BE.Importe = 88.4D : dlg.BE.Glosa = "BANCO"
+            dlg.Show()
+            Ctl(dlg, "btnGrabar").PerformClick()
+            Assert.Equal("1", dlg.Tag)
+            Assert.Equal(-88.4D, dlg.BE.Importe)
+        End Using
+    End Sub
+
+    ''' <summary>A saved credit reopens with the frequency its letters were given (15 days) and keeps its letter.</summary>
+    <Fact>
+    Public Sub CreditoGuardadoReabreConSuFrecuencia()
+        Dim fecha = New Date(2026, 11, 2)
+        Dim letra As New Documento_Transaccion_BE With {.Codigo_Documento = Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar"), .Numero_Serie = 1,
+            .Numero_Documento = 61, .Fecha_Documento = fecha, .Fecha_Vencimiento = fecha.AddDays(15), .IdPersona = 15, .Tipo_Persona = 1, .Codigo_Moneda = "01",
+            .Tipo_Cambio = 3.75D, .Importe_Total = 40D, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)}
+        Dim id = Credito_BL.Nuevo(New Credito_BE With {.Fecha = fecha, .Importe = 40D, .Tipo_Cambio = 3.75D, .Glosa = "CREDITO", .Codigo_Moneda = "01", .IdPersona = 15,
+            .Tipo_Persona = 1, .Detalles = New List(Of Credito_BE.DetalleBE)}, Nothing, Nothing, New List(Of Documento_Transaccion_BE) From {letra}, Nothing)
+        Using F As New Tran_Documento_Letra_X_Cobrar_Edit
+            F.Id_Registro = id
+            F.Show()
+            Assert.Equal(15D, CDec(Ctl(F, "spFrecuencia").Value))
+            Assert.Equal(1, DirectCast(Ctl(F, "GridControl2").DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
+    ''' <summary>The documents picker (Agregar Doc.) shows the person it is given and lists only that person's documents.</summary>
+    <Fact>
+    Public Sub SelectorDeDocumentosMuestraSuPersona()
+        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the picker colours its rows by them
+        Using F As New Registrado
+            F.Flag_CxC = True
+            F.IdPersona = 15
+            F.Filtro_P = "1 = 0" : F.Filtro_C = "1 = 1"
+            F.Show()
+            Assert.Equal("CLIENTE DEMO S.A.C.", Ctl(F, "busProveedor").Descripcion)
+        End Using
+    End Sub
+
+    ''' <summary>A scheduled supplier invoice opened from its schedule (306) offers Procesar and Rechazar and its payment forms.</summary>
+    <Fact>
+    Public Sub FacturaProgramadaSeProcesaORechazaAlRecepcionarla()
+        Dim id = CInt(Ejecutar("INSERT INTO documentos_recepcion_cabecera (idpersona, codigo_documento, documento, fecha_emision, fecha_vencimiento, fecha_recepcion, codigo_moneda, " &
+                               "codigo_forpag, tipo_cambio, glosa, flag_programado, codigo_programacion) VALUES (2, '001', 'F061-000001', @f, @f, @f, '01', '003', 3.75, 'PROGRAMADA', 'S', '1') " &
+                               "RETURNING codigo_recepcion", "@f", New Date(2026, 12, 1)))
+        Try
+            Using F As New Tran_Documento_Recepcion_Compra_Edit
+                F.Codigo_Programacion = 1
+                F.Id_Registro = id
+                F.Show()
+                Assert.True(Ctl(F, "btnProcesar").Visible)
+                Assert.True(Ctl(F, "btnRechazar").Visible)
+                Assert.Equal("003", Ctl(F, "cbFormaPago").EditValue)
+                Assert.NotNull(Ctl(F, "cbFormaPago").Properties.DataSource)
+            End Using
+        Finally
+            Ejecutar("DELETE FROM documentos_recepcion_cabecera WHERE codigo_recepcion = @id", "@id", id)
+        End Try
+    End Sub
+
+    ''' <summary>Compra (294) from the menu: a new line starts on its calculation type and computes its tax at the month's IGV.</summary>
+    <Fact>
+    Public Sub LineaDeCompraCalculaSuImpuesto()
+        Using principal As New Principal
+            principal.Show()
+            Dim F As Form = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Documento_Recepcion_Compra_No_Registrado"))
+            Assert.Equal("POR IMPORTE", Ctl(F, "cbTipoCalculo").Text)
+            Ctl(F, "txtImporte").EditValue = 100D
+            Assert.Equal(18D, CDec(Ctl(F, "txtImpuesto").EditValue))
+            Assert.Equal(118D, CDec(Ctl(F, "txtTotal").EditValue))
+        End Using
+    End Sub
+
+End Class
