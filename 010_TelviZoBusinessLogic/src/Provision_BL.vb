@@ -33,6 +33,9 @@ Public Class Provision_BL
                                Datos.DeBE(d, "@id", BE.IdProvision, "@idanexo", d.IdAnexo))
                 Next
             End If
+            ' A provision made from a received document processes it (Documento_Recepcion_BL.Extorna takes this back).
+            If BE.Codigo_Recepcion > 0 Then l.Ejecutar("UPDATE documentos_recepcion_cabecera SET flag_procesado = 'S', idprovision = @p, obs_procesado = @o WHERE codigo_recepcion = @r",
+                                                       "@p", BE.IdProvision, "@o", If(BE.Obs_Aprobado, ""), "@r", BE.Codigo_Recepcion)
             l.Confirmar()
         End Using
         Return BE.IdProvision

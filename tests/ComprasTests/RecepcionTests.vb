@@ -34,4 +34,17 @@ Public Class RecepcionTests
         Assert.Equal(118D, rechazado.Total_Soles)
     End Sub
 
+    <Fact>
+    Public Sub Documento_procesado_queda_con_su_provision()
+        Dim BE As New Documento_Recepcion_BE With {.IdPersona = 2, .Codigo_Documento = "001", .Documento = "F061-" & (Now.Ticks Mod 100000000), .Fecha_Emision = Today,
+                                                   .Fecha_Recepcion = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.5D, .Total_Soles = 118, .Neto_Pagar_Soles = 118}
+        Assert.True(Documento_Recepcion_BL.Nuevo(BE))
+        ' The provision Procesar makes of it (Grabar_Provision).
+        Dim prov = Provision_BL.Nuevo(New Provision_BE With {.Codigo_Recepcion = BE.Codigo_Recepcion, .IdPersona = 2, .Tipo_Persona = 2, .Codigo_Documento = "001",
+            .Documento = BE.Documento, .Fecha = Today, .Vencimiento = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.5D, .Total_Soles = 118, .A_Pagar = "S"}, 0, Nothing)
+        Dim leido = Documento_Recepcion_BL.Obtener_Cabecera(BE.Codigo_Recepcion)
+        Assert.Equal("S", leido.Flag_Procesado)
+        Assert.Equal(prov, leido.IdProvision)
+    End Sub
+
 End Class
