@@ -15,11 +15,20 @@ Public Class DocumentoVentaAsincrono_BE
     Public Property Identidad As String
     Public Property Nombre As String
     Public Property idSucursal As Integer
+    ''' <summary>Empresa y documento (serie-numero) de la venta; el mensaje no los trae: los pone DocumentoVentaAsincrono_BL.</summary>
+    Public Property IdEmpresa As Integer
+    Public Property Documento As String
     Public Property Codigo_Moneda As String
     Public Property Tipo_Cambio As Decimal
     Public Property Importe_SubTotal As Decimal
     Public Property Importe_Descuento As Decimal
     Public Property Importe_IGV As Decimal
+    ''' <summary>El impuesto con el nombre de su columna en CABECERA_DOCUMENTO: el Importe_IGV del mensaje.</summary>
+    Public ReadOnly Property Importe_Impuesto As Decimal
+        Get
+            Return Importe_IGV
+        End Get
+    End Property
     Public Property Importe_Total As Decimal
     Public Property Codigo_Estado As String
     Public Property Glosa As String

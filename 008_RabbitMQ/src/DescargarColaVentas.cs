@@ -74,9 +74,10 @@ namespace RabbitMQ
             // original text. A parse error throws past the SqlException catch.
             venta_asincrona_completa = JsonConvert.DeserializeObject<DocumentoVentaAsincrono_BE>(cadena.Replace("&nbsp;", " "));
 
-            // The parts are concatenated without a separator. For example, "F" + 3 + 10 gives
-            // "F310", the same as "F" + 31 + 0.
-            IDORDER = venta_asincrona_completa.Codigo_Documento + venta_asincrona_completa.Numero_Serie + venta_asincrona_completa.Numero_Documento;
+            // The parts are concatenated without a separator, the document code as a number (a code
+            // that is none gives 0), as the store-sales tray joins a registered sale's: "03" + 1 + 10
+            // gives "3110", the same as "3" + 11 + 0.
+            IDORDER = (int.TryParse(venta_asincrona_completa.Codigo_Documento, out int codigo) ? codigo : 0).ToString() + venta_asincrona_completa.Numero_Serie + venta_asincrona_completa.Numero_Documento;
             personal = venta_asincrona_completa.Idpersona;
             // The machine comes from the message body, overriding the Maquina argument.
             Maquina = venta_asincrona_completa.Maquina_creacion;

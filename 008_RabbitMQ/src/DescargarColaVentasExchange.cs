@@ -70,9 +70,10 @@ namespace RabbitMQ
             // outside the SqlException catch.
             venta_asincrona_completa = JsonConvert.DeserializeObject<DocumentoVentaAsincrono_BE>(cadena.Replace("&nbsp;", " "));
 
-            // The order id joins document code, series and number with no separator. For example,
-            // "B" + 1 + 25 gives "B125", which is the same result as "B" + 12 + 5.
-            IDORDER = venta_asincrona_completa.Codigo_Documento + venta_asincrona_completa.Numero_Serie + venta_asincrona_completa.Numero_Documento;
+            // The order id joins document code (as a number, 0 when it is none, as the store-sales
+            // tray joins a registered sale's), series and number with no separator. For example,
+            // "03" + 1 + 25 gives "3125", which is the same result as "3" + 12 + 5.
+            IDORDER = (int.TryParse(venta_asincrona_completa.Codigo_Documento, out int codigo) ? codigo : 0).ToString() + venta_asincrona_completa.Numero_Serie + venta_asincrona_completa.Numero_Documento;
             personal = venta_asincrona_completa.Idpersona;
             // The machine from the message replaces the one passed in, so the Maquina given to
             // downQueue is not stored for sales.

@@ -11,10 +11,15 @@ Public Class DocumentoVentaAsincrono_BL
     ''' <summary>
     ''' Registers the sale: its header in CABECERA_DOCUMENTO and each of its lines (a list property of
     ''' the BE) in DETALLE_DOCUMENTO under the new IDTRANSACCION, in one transaction. Each table gets the
-    ''' BE's values for the columns it has (same name, any case; the header's IDTRANSACCION is generated). Returns the new IDTRANSACCION.
+    ''' BE's values for the columns it has (same name, any case; the header's IDTRANSACCION is generated, its company and document are
+    ''' set when the message has none). Returns the new IDTRANSACCION.
     ''' </summary>
     Public Function NuevoComercialAsincrono(ByVal BE As DocumentoVentaAsincrono_BE) As Integer
         Using l As New Datos.Lote()
+            ' the sale's company is its store's; its document is the series (as documento_serie names it) and number
+            If BE.IdEmpresa = 0 Then BE.IdEmpresa = CInt(l.Escalar("SELECT COALESCE(MAX(idempresa), @e) FROM m_sucursales WHERE idsucursal = @s", "@e", Datos.IdEmpresa(), "@s", BE.idSucursal))
+            If String.IsNullOrEmpty(BE.Documento) Then BE.Documento = CStr(l.Escalar("SELECT COALESCE(MAX(serie), @f) FROM documento_serie WHERE codigo_documento = @d AND numero_serie = @s",
+                "@f", Format(BE.Numero_Serie, "000"), "@d", If(BE.Codigo_Documento, ""), "@s", BE.Numero_Serie)) & "-" & Format(BE.Numero_Documento, "00000000")
             Dim id As Integer = Insertar(l, "CABECERA_DOCUMENTO", BE, Nothing)
             For Each pr In BE.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
                 Dim lista = TryCast(pr.GetValue(BE, Nothing), IList)

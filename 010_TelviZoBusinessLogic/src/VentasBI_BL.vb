@@ -70,7 +70,8 @@ Public Class VentasBI_BL
         Return Datos.Tabla("SELECT DISTINCT p.idpersona, p.persona, p.numero_identidad, p.persona AS TXD FROM cabecera_documento c INNER JOIN persona p ON p.idpersona = c.idpersona ORDER BY p.persona")
     End Function
 
-    ''' <summary>Warehouse movements between the dates (a: movement line, b: product); Filtro is given SQL over them.</summary>
+    ''' <summary>Warehouse movements between the dates (a: movement line, b: product); Filtro is given SQL over them. A sale's movement
+    ''' (flag_venta) gives its sale document (doc_vta): other movements keep other ids in idtransaccion (a transformation its own).</summary>
     Public Shared Function DMMovimiento(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT a.*, b.producto, b.producto2, b.codigo_barras, b.codigo_padre, b.categoria, b.linea, b.sublinea, b.marca, b.temporada, b.coleccion, b.origen, " &
             "al.almacen, ad.almacen AS almacen_destino, e.empresa FROM (SELECT k.idkardex, k.idempresa, k.idalmacen, k.idalmacen_destino, k.idmovimiento, k.tipo_movimiento, k.fecha, k.glosa, " &
@@ -78,7 +79,7 @@ Public Class VentasBI_BL
             "CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS ingresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS salidas, " &
             "CASE WHEN k.tipo_movimiento = 'S' THEN -d.cantidad ELSE d.cantidad END AS saldo, d.costo_movimiento, " &
             "(SELECT m.movimiento_almacen FROM almacen_movimiento m WHERE m.idmovimiento = k.idmovimiento) AS movimiento_almacen, " &
-            "(SELECT c.documento FROM cabecera_documento c WHERE c.idtransaccion = k.idtransaccion AND k.idtransaccion <> 0) AS doc_vta, " &
+            "(SELECT c.documento FROM cabecera_documento c JOIN almacen_movimiento m ON m.idmovimiento = k.idmovimiento AND m.flag_venta = 'S' WHERE c.idtransaccion = k.idtransaccion AND k.idtransaccion <> 0) AS doc_vta, " &
             "CASE WHEN k.tipo_movimiento = 'E' THEN k.numero_documento_factura END AS guia_ingreso, (SELECT 'OC-' || CAST(o.numero_orden AS varchar(20)) FROM compras_orden_cabecera o WHERE o.idorden = COALESCE(NULLIF(d.idorden, 0), k.idorden)) AS nro_oc, " &
             "(SELECT p.persona FROM persona p WHERE p.idpersona = k.idpersona AND k.tipo_persona = 2) AS proveedor, " &
             "(SELECT MAX(s.usuario_creacion) FROM compras_orden_detalle od JOIN compras_solicitud_cabecera s ON s.idsolicitud = od.idsolicitud WHERE od.idorden = COALESCE(NULLIF(d.idorden, 0), k.idorden)) AS usuario_solicitante " &
@@ -119,17 +120,18 @@ Public Class VentasBI_BL
 
     ''' <summary>The company's products sold with their lowest and highest unit cost (MINSOLES, MAXSOLES).</summary>
     Public Function DMVentas_CostoMinimo(ByVal IdEmpresa As Object) As DataTable
-        Return Datos.Tabla("SELECT c.idempresa AS IDEMPRESA, l.codigo_producto AS CODIGO_PRODUCTO, p.producto AS PRODUCTO, MIN(l.costo_unitario) AS MINSOLES, MAX(l.costo_unitario) AS MAXSOLES " &
+        Return Datos.Tabla("SELECT c.idempresa AS IDEMPRESA, e.empresa AS EMPRESA, l.codigo_producto AS CODIGO_PRODUCTO, p.producto AS PRODUCTO, MIN(l.costo_unitario) AS MINSOLES, MAX(l.costo_unitario) AS MAXSOLES " &
                            "FROM detalle_documento l INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
-                           "WHERE c.idempresa = @e AND c.codigo_estado <> '05' GROUP BY c.idempresa, l.codigo_producto, p.producto ORDER BY l.codigo_producto", "@e", CInt(Val(If(IdEmpresa, 0))))
+                           "LEFT JOIN empresa e ON e.idempresa = c.idempresa WHERE c.idempresa = @e AND c.codigo_estado <> '05' GROUP BY c.idempresa, e.empresa, l.codigo_producto, p.producto ORDER BY l.codigo_producto", "@e", CInt(Val(If(IdEmpresa, 0))))
     End Function
 
-    ''' <summary>The company's lines sold with their cost, for the costing screen (Costo_Unitario_Cocinado is the cost to set).</summary>
+    ''' <summary>The company's products sold with their average unit cost (COSTO_UNITARIO_MN: the lines' cost weighted by their quantities).</summary>
     Public Function DMVentasCostosP(ByVal IdEmpresa As Object) As DataTable
-        Return Datos.Tabla("SELECT c.idempresa, e.empresa, c.idtransaccion, l.secuencia, c.fecha_documento, c.numero_documento, l.codigo_producto, p.producto, l.cantidad, " &
-                           "l.costo_unitario, l.costo_unitario AS Costo_Unitario_Cocinado, l.cantidad * l.costo_unitario AS costo_venta FROM detalle_documento l " &
+        Return Datos.Tabla("SELECT c.idempresa AS IDEMPRESA, e.empresa AS EMPRESA, l.codigo_producto AS CODIGO_PRODUCTO, p.producto AS PRODUCTO, " &
+                           "ROUND(SUM(l.cantidad * l.costo_unitario) / NULLIF(SUM(l.cantidad), 0), 4) AS COSTO_UNITARIO_MN FROM detalle_documento l " &
                            "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
-                           "LEFT JOIN empresa e ON e.idempresa = c.idempresa WHERE c.idempresa = @e AND c.codigo_estado <> '05' ORDER BY c.fecha_documento", "@e", CInt(Val(If(IdEmpresa, 0))))
+                           "LEFT JOIN empresa e ON e.idempresa = c.idempresa WHERE c.idempresa = @e AND c.codigo_estado <> '05' GROUP BY c.idempresa, e.empresa, l.codigo_producto, p.producto " &
+                           "ORDER BY l.codigo_producto", "@e", CInt(Val(If(IdEmpresa, 0))))
     End Function
 
     ''' <summary>Sets the unit cost of the company's lines of the product sold between the dates.</summary>

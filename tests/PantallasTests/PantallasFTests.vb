@@ -112,6 +112,34 @@ Public Class PantallasFTests
         End Try
     End Sub
 
+    ''' <summary>DM Actualizar's cost tabs: a product's average cost (weighted by the units sold) and its company.</summary>
+    <Fact>
+    Public Sub DMVentasEditDaElCostoPromedioYLaEmpresaDelProducto()
+        Dim codigo = "PFCP" & Now.Ticks Mod 100000000
+        Dim ids = {Venta(New Date(2001, 9, 3), codigo, 1, 30), Venta(New Date(2001, 9, 4), codigo, 3, 90)}
+        Try
+            Ejecutar("UPDATE detalle_documento SET costo_unitario = CASE WHEN cantidad = 1 THEN 10 ELSE 20 END WHERE codigo_producto = @c", "@c", codigo)
+            Using pantalla As New DMVentasEdit
+                pantalla.Show()
+                For Each t In {({"XtraTabPage2", "cboEmpresa", "btnBuscar2", "gcCostosPromedios"}), ({"XtraTabPage3", "cboEmpCosMin", "btnBuscarMin", "gcCostoMin"})}
+                    Ctl(pantalla, "XtraTabControl1").SelectedTabPage = Ctl(pantalla, t(0))
+                    Ctl(pantalla, t(1)).EditValue = 1
+                    Ctl(pantalla, t(2)).PerformClick()
+                    Dim limite = Now.AddSeconds(60)
+                    Do
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(20)
+                    Loop Until Not Ctl(pantalla, "hiloDatos").IsBusy OrElse Now > limite
+                    Dim fila = Tabla(pantalla, t(3)).Select("CODIGO_PRODUCTO = '" & codigo & "'").Single()
+                    Assert.Equal(Ejecutar("SELECT empresa FROM empresa WHERE idempresa = 1"), fila("EMPRESA"))
+                    If t(3) = "gcCostosPromedios" Then Assert.Equal(17.5D, CDec(fila("COSTO_UNITARIO_MN")))
+                Next
+            End Using
+        Finally
+            BorrarVentas(ids)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub MovimientosBuscarMuestraDocumentosLineasYElDetalleDelDocumento()
         Dim codigo = "PFMV" & Now.Ticks Mod 100000000

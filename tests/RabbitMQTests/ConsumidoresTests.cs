@@ -110,7 +110,7 @@ namespace RabbitMQTests
             string numero = (DateTime.Now.Ticks % 1000000000).ToString();
             Publicar(cola, Venta(numero, "TDA4"));
 
-            var v = Filas(cola, "031" + numero).Rows[0];
+            var v = Filas(cola, "31" + numero).Rows[0];
             mq.salir(cola);
             Assert.Equal(new object[] { "09", "3", "7", "CAJA-07", "4", "TDA4" }, new[] { v["estado"], v["tipo"], v["idpersona"], v["MAQUINA"], v["IDMESSAGE"], v["destination"] });
         }
@@ -127,9 +127,9 @@ namespace RabbitMQTests
             Publicar(cola, Venta(numero, "TDA5"), "M1");
             Publicar(cola, Venta(otro, "TDA4"), "M1");
 
-            Filas(cola, "031" + otro);
+            Filas(cola, "31" + otro);
             mq.salir(cola);
-            var filas = Filas(cola, "031" + numero);
+            var filas = Filas(cola, "31" + numero);
             Assert.Equal("TDA4", Assert.Single(filas.Rows.Cast<System.Data.DataRow>())["destination"]);
         }
 
