@@ -23,8 +23,8 @@ Public Class PantallasColasTests
     End Function
 
     Private Shared Sub Borrar(numero As Integer)
-        Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion IN (SELECT idtransaccion FROM cabecera_documento WHERE codigo_documento = '03' AND numero_serie = 1 AND numero_documento = @n)", "@n", numero)
-        Ejecutar("DELETE FROM cabecera_documento WHERE codigo_documento = '03' AND numero_serie = 1 AND numero_documento = @n", "@n", numero)
+        Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion IN (SELECT idtransaccion FROM cabecera_documento WHERE codigo_documento = '03' AND numero_serie = 1 AND numero_documento = @n); " &
+                 "DELETE FROM cabecera_documento WHERE codigo_documento = '03' AND numero_serie = 1 AND numero_documento = @n", "@n", numero)
     End Sub
 
     <Fact>
