@@ -68,7 +68,7 @@ Public Class Documento_Transaccion_BL
     ''' <summary>Documents sold on credit, with the collections of the period to account for.</summary>
     Public Shared Function Listar_Todos_Cabecera_Credito(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
         ' With what its list (ContabilizarVentasCredito) shows: the document, its person, currency and branch's cost centre, and the unticked mark.
-        Dim lista = Movimientos.Replace("SELECT a.idtransaccion,", "SELECT c.abreviado || ' ' || h.documento AS doc, p.persona, p.numero_identidad, h.fecha_documento, " &
+        Dim lista = Movimientos.Replace("SELECT a.idtransaccion,", "SELECT c.abreviado || ' ' || h.documento AS doc, c.abreviado, p.persona, p.numero_identidad, h.fecha_documento, " &
             "h.fecha_documento AS fecha_venta, mo.abreviado AS mon, a.importe AS importe_total, a.importe_mn AS importe_total_soles, a.importe_me AS importe_total_dolares, " &
             "s.centro_costo, 'N' AS ok, (SELECT " & Voucher_BL.Comprobante & " FROM voucher v WHERE v.idvoucher = a.idvoucher_cobranza) AS comprobante_cobranza, a.idtransaccion,").Replace(" WHERE a.codigo_estado <> '05'", " LEFT JOIN persona p ON p.idpersona = h.idpersona " &
             "LEFT JOIN moneda mo ON mo.codigo_moneda = a.codigo_moneda LEFT JOIN m_sucursales s ON s.idsucursal = h.idsucursal WHERE a.codigo_estado <> '05'")

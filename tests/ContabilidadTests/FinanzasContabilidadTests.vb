@@ -71,30 +71,18 @@ Public Class FinanzasContabilidadTests
     End Sub
 
     <Fact>
-    Public Sub Venta_al_credito_y_su_cobranza_se_contabilizan_con_sus_pagos_y_muestran_su_voucher()
+    Public Sub Venta_contabilizada_muestra_su_voucher_como_comprobante()
         Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
             .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 50D,
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
             .Precio_Unitario = 50D, .Importe_Total = 50D}})}
         Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
-        Dim Asiento = Function(libro As String) Voucher_BL.Nuevo(New Voucher_BE With {.Anio = Today.Year, .Mes = Today.Month, .Codigo_Libro = libro, .Fecha = Today,
-            .Glosa = "VENTA", .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Moneda = "S",
-            .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("1212", "D", 50D), VoucherTests.Linea("7011", "H", 50D)}})
         ' Contabilizar Ventas: the list's Comprobante is the sale's voucher.
-        Dim venta = Asiento("VE")
+        Dim venta = Voucher_BL.Nuevo(New Voucher_BE With {.Anio = Today.Year, .Mes = Today.Month, .Codigo_Libro = "VE", .Fecha = Today, .Glosa = "VENTA",
+            .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Moneda = "S",
+            .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("1212", "D", 50D), VoucherTests.Linea("7011", "H", 50D)}})
         Documento_Transaccion_BL.actualizaVoucher(doc.IdTransaccion, venta)
         Assert.Equal("VE-", Left(CStr(Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("comprobante")), 3))
-        ' A collection of Ver Cancelación (298), posted by Contabilizar Ventas Crédito (319): its payments give the debit lines.
-        Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
-            .idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_forma_pagoventa = "001", .codigo_moneda = "01", .tipo_cambio = 3.75D, .importe = 12.5D,
-            .importe_mn = 12.5D, .importe_me = 3.33D}})
-        Dim cobranza = Documento_Transaccion_BL.Listar_Todos_Cabecera_Credito(Today, Today, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)
-        Dim pago = DocumentoVenta_BL.traerMovimientosPorIDCredito(doc.IdTransaccion, cobranza("fecha_cobranza")).Rows.Cast(Of DataRow).Single()
-        Assert.Equal("001", pago("codigo_forma_pagoventa"))
-        Assert.Equal(12.5D, CDec(pago("importe_total")))
-        Assert.Equal("1011", General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("TICKETS EN SOLES", Today.Year))
-        Documento_Transaccion_BL.actualizaVoucherCobranzaCredito(doc.IdTransaccion, cobranza("movimiento"), Asiento("IN"), cobranza("fecha_cobranza"))
-        Assert.Equal("IN-", Left(CStr(Documento_Transaccion_BL.Listar_Todos_Cabecera_Credito(Today, Today, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("comprobante_cobranza")), 3))
     End Sub
 
     <Fact>

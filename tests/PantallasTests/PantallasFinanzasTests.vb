@@ -74,6 +74,29 @@ Public Class PantallasFinanzasTests
         End Try
     End Sub
 
+    ''' <summary>Contabilizar Ventas Crédito (319): a collection of Ver Cancelación (298) is posted with its cash on the debit, and the list shows its voucher.</summary>
+    <Fact>
+    Public Sub CobranzaDeCreditoSeContabilizaConSuDebe()
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 59D,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
+            .Precio_Unitario = 59D, .Importe_Total = 59D}})}
+        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        ' What Tran_Documento_Cancelacion.Grabar records.
+        Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
+            .idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_forma_pagoventa = "001", .codigo_moneda = "01", .tipo_cambio = 3.75D, .importe = 12.5D,
+            .importe_mn = 12.5D, .importe_me = 3.33D}})
+        Using F As New ContabilizarVentasCredito
+            F.Show()
+            F.actualizar_inicio() : F.actualizar_fin()
+            DirectCast(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion=" & doc.IdTransaccion)(0)("ok") = True
+            F.voucherInicio()
+        End Using
+        Dim id = Ejecutar("SELECT idvoucher_cobranza FROM movimiento_documento WHERE idtransaccion = @t", "@t", doc.IdTransaccion)
+        Assert.Equal("1011 D 12.50, 1212 H 12.50", Ejecutar("SELECT string_agg(cuenta || ' ' || dh || ' ' || importe_soles, ', ' ORDER BY dh) FROM voucher_detalle WHERE idvoucher = @v", "@v", id))
+        Assert.StartsWith("IN-", CStr(Documento_Transaccion_BL.Listar_Todos_Cabecera_Credito(Today, Today, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("comprobante_cobranza")))
+    End Sub
+
     ''' <summary>Compra (294) from the menu: a new line starts on its calculation type and computes its tax at the month's IGV.</summary>
     <Fact>
     Public Sub LineaDeCompraCalculaSuImpuesto()
