@@ -171,7 +171,7 @@ INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abrevi
 -- The exits of the store transfers (TransferenciasTiendas, DevolucionCD): 39 for TIENDA A TIENDA (type 5), 40 for CD A CD (type 6)
 INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abreviado, entrada_salida, idmovimiento_inverso, flag_valorizar, flag_transferencia) VALUES
     (39, 'TRANSFERENCIA TIENDA A TIENDA (SALIDA)', 'TRF-TT', 'S', 4, 'N', 'S'), (40, 'TRANSFERENCIA CD A CD (SALIDA)', 'TRF-CD', 'S', 4, 'N', 'S');
--- The exit of a seller's itinerant route: a guide of this movement carries the dispatch order (OD) picked in Mov. Internos / Partes
+-- The exit of a seller's itinerant route: a guide of this movement carries the dispatch order (OD) picked in Mov. Internos
 INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abreviado, entrada_salida, idmovimiento_inverso, flag_valorizar, flag_itinerante) VALUES
     (41, 'SALIDA POR DISTRIBUCION (ITINERANTE)', 'DIST-S', 'S', 0, 'N', 'S');
 SELECT setval(pg_get_serial_sequence('mb_demo.almacen_movimiento', 'idmovimiento'), 11);
