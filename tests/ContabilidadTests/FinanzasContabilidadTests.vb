@@ -61,9 +61,43 @@ Public Class FinanzasContabilidadTests
         Dim leido = Documento_Caja_BL.ObtenerCabecera(doc.IdTransaccion)
         Assert.Equal(450D, leido.Importe_ACuenta)
         Assert.Equal("09", leido.Codigo_Estado)
+        ' The receivables (298) count the same collection.
+        Dim cartera = Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)
+        Assert.Equal(450D, CDec(cartera("importe_acuenta")))
+        Assert.Equal(2, Documento_Transaccion_BL.Listar_Todos_Movimientos(doc.IdTransaccion).Rows.Count)
         Dim pagos = Documento_Caja_BL.Listar_Todos_Movimientos(doc.IdTransaccion, Nothing, Nothing)
         Assert.Equal(150D, CDec(pagos.Select("codigo_moneda='02'")(0)("importe_mn")))
         Assert.Equal(300D, CDec(ConsultasVentasCaja_BL.Listar_Cierre_Caja("01", cuenta, 1, 1, Today, Today).Select("codigo_forma_pagoventa='995'")(0)("imp_s")))
+    End Sub
+
+    <Fact>
+    Public Sub Venta_contabilizada_muestra_su_voucher_como_comprobante()
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 50D,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
+            .Precio_Unitario = 50D, .Importe_Total = 50D}})}
+        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        ' Contabilizar Ventas: the list's Comprobante is the sale's voucher.
+        Dim venta = Voucher_BL.Nuevo(New Voucher_BE With {.Anio = Today.Year, .Mes = Today.Month, .Codigo_Libro = "VE", .Fecha = Today, .Glosa = "VENTA",
+            .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Moneda = "S",
+            .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("1212", "D", 50D), VoucherTests.Linea("7011", "H", 50D)}})
+        Documento_Transaccion_BL.actualizaVoucher(doc.IdTransaccion, venta)
+        Assert.Equal("VE-", Left(CStr(Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("comprobante")), 3))
+    End Sub
+
+    <Fact>
+    Public Sub Asiento_de_letras_da_al_documento_elegido_la_cuenta_por_cobrar_de_su_moneda()
+        Dim TB = Credito_BL.Listar_Todos_Detalles(0)
+        TB.Rows.Add(TB.NewRow)
+        TB.Rows(0)("idtransaccion") = 5 : TB.Rows(0)("cuenta") = "" : TB.Rows(0)("codigo_moneda") = "02" : TB.Rows(0)("dh") = "H" : TB.Rows(0)("importe") = 10D
+        Dim Vou = Asiento_BL.Asiento_Documento_Letra_x_Cobrar(New Credito_BE With {.Fecha = New Date(2026, 9, 1), .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Glosa = "LETRAS"}, TB, Nothing)
+        Assert.Equal("1213", Vou.Detalles.Single().Cuenta)
+    End Sub
+
+    <Fact>
+    Public Sub Lineas_contables_se_listan_una_vez_cada_una()
+        Dim lineas = New LineaContable_BL().traerLineasContables(Nothing, Nothing)
+        Assert.Equal(lineas.Rows.Count, lineas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("tipo_producto"))).Distinct().Count())
     End Sub
 
     <Fact>
@@ -137,7 +171,7 @@ Public Class FinanzasContabilidadTests
         Dim Linea = Function(c As String, dh As String) New Liquidacion_BE.DetalleBE With {.Cuenta = c, .DH = dh, .Importe = If(dh = "H", -80D, 80D), .Tipo_Cambio = 3.75D,
             .Codigo_Moneda = "01", .No_Registrado = "S", .IdPersona = 2, .Tipo_Persona = 2, .Glosa = "LIQ", .Codigo_Documento = "", .Documento = ""}
         Dim BE As New Liquidacion_BE With {.Fecha = New Date(2026, 10, 5), .Glosa = "LIQ", .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .IdPersona = 2, .Tipo_Persona = 2,
-            .Codigo_Estado = "01", .Detalles = New List(Of Liquidacion_BE.DetalleBE) From {Linea("4212", "D"), Linea("1041", "H")}}
+            .Detalles = New List(Of Liquidacion_BE.DetalleBE) From {Linea("4212", "D"), Linea("1041", "H")}}
         Dim Vou As New Voucher_BE With {.Fecha = BE.Fecha, .Anio = 2026, .Mes = 10, .Codigo_Libro = "LI", .Glosa = "LIQ", .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Moneda = "S",
             .Detalles = New List(Of Voucher_BE.DetalleBE) From {VoucherTests.Linea("4212", "D", 80D), VoucherTests.Linea("1041", "H", -80D)}}
         Dim factura = CompensacionTests.Provision("001", 80D)
@@ -151,6 +185,7 @@ Public Class FinanzasContabilidadTests
         Assert.Equal(0D, CDec(Provision_BL.Listar_Todos_Cabecera(0, 0, "a.idprovision=" & factura, False, True, False).Rows(0)("saldo_total_soles")))
         Assert.True(Vou.IdVoucher > 0)
         Assert.Equal(Vou.IdVoucher, Liquidacion_BL.Obtener_Cabecera(id).IdVoucher)
+        Assert.Equal("01", Liquidacion_BL.Obtener_Cabecera(id).Codigo_Estado)
         Dim haber = Liquidacion_BL.Listar_Todos_Detalles(id).Select("dh='H'")(0)
         Assert.Equal("N", Vou.Asiento_Descuadrado)
         Assert.Equal(-80D, CDec(haber("importe_soles")))
