@@ -95,8 +95,10 @@ Public Class PantallasInventarioReposicionTests
     ''' series typed in its header and values each line at the consumed cost.</summary>
     <Fact>
     Public Sub TransformacionNuevaSinServiciosAjenosYSalidaConSerieYCosto()
-        Dim orden = CInt(Ejecutar("INSERT INTO compras_orden_cabecera (idpersona, fecha_emision, codigo_moneda, codigo_estado) VALUES (2, @f, '01', '25') RETURNING idorden", "@f", Now))
-        Ejecutar("INSERT INTO compras_orden_detalle (idorden, secuencia, codigo_producto, cantidad, precio_unitario, importe_total, flag_inventario) VALUES (@o, 1, 'SERV', 6, 840, 5040, 'N')", "@o", orden)
+        ' an approved order with a service line open to transformations
+        Dim orden = CInt(Ejecutar("WITH o AS (INSERT INTO compras_orden_cabecera (idpersona, fecha_emision, codigo_moneda, codigo_estado) VALUES (2, @f, '01', '25') RETURNING idorden) " &
+                                  "INSERT INTO compras_orden_detalle (idorden, secuencia, codigo_producto, cantidad, precio_unitario, importe_total, flag_inventario) " &
+                                  "SELECT idorden, 1, 'SERV', 6, 840, 5040, 'N' FROM o RETURNING idorden", "@f", Now))
         Try
             Dim p = Producto(), nuevo = Producto()
             Dim glosa = "TRANSFORMACION " & Now.Ticks
