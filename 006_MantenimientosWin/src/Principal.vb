@@ -130,6 +130,13 @@ Public Class Principal
         Select Case pantalla.GetType().Name
             Case "TipoCambioEdit"
                 pantalla.Nuevo = True
+            Case "ReposicionesTipoEdit"
+                pantalla.flag_nuevo = True
+            Case "SaldosInicialesEdit"
+                ' A new balance (an empty product) unless one of the saved ones is chosen; its year and warehouse are set before the product.
+                pantalla.Anio = Now.Year
+                pantalla.Codigo_Producto = ""
+                Return Elegir(pantalla, Busqueda.SaldosIniciales, True)
             Case "Usuario_Edit"
                 pantalla.IDRegistro = Nothing
             Case "Man_Producto"
@@ -142,6 +149,8 @@ Public Class Principal
                 Return Elegir(pantalla, Busqueda.CentrosCosto, False)
             Case "Tran_Cuenta_Partida_Concepto"
                 pantalla.Anio = Now.Year
+            Case "Tran_Documento_Recepcion_Compra_No_Registrado"
+                pantalla.IGV = Parametro_BL.Obtener_Variable(Now.Year, Now.Month, "tasa_igv")
             Case "VentaTortevexDet"
                 pantalla.fecha = Now.ToShortDateString()
                 pantalla.idsucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))
@@ -172,6 +181,7 @@ Public Class Principal
         DocumentosPorCobrar = 9502
         Ventas = 9503
         CentrosCosto = 9504
+        SaldosIniciales = 9505
     End Enum
 
     ''' <summary>
