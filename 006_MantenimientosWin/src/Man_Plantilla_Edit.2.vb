@@ -8,7 +8,7 @@ Partial Public Class Man_Plantilla_Edit
     Inherits DevExpress.XtraEditors.XtraForm
 
     Dim Ruta_Archivo As String
-    Dim BE As Plantilla_BE
+    Dim BE As New Plantilla_BE
     Dim Rpt As XtraReport
 
 

@@ -176,4 +176,24 @@ Public Class PantallasOtrasTests
         End Try
     End Sub
 
+    ''' <summary>Plantillas (Man_Plantilla) -> Nuevo: the designer opens on the type's report and Grabar stores a new template
+    ''' with its layout (the edit form's record was never made for a new template).</summary>
+    <Fact>
+    Public Sub PlantillaNuevaSeGrabaConSuDiseno()
+        General.TB_Estados = TelviZo.BusinessLogic.Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
+        Try
+            Using lista As New Man_Plantilla
+                lista.Show()
+                Ctl(lista, "cbPlantilla").EditValue = General.ePlantilla.Documento_Venta
+                lista.Nuevo()
+                Dim pantalla = Application.OpenForms.OfType(Of Man_Plantilla_Edit).Single()
+                Ctl(pantalla, "txtPlantilla").EditValue = "PLANTILLA NUEVA T"
+                pantalla.Grabar()
+            End Using
+            Assert.Contains("DisplayName=""Documento de venta""", CStr(Ejecutar("SELECT archivo FROM plantilla WHERE plantilla = 'PLANTILLA NUEVA T'")))
+        Finally
+            Ejecutar("DELETE FROM plantilla WHERE plantilla = 'PLANTILLA NUEVA T'")
+        End Try
+    End Sub
+
 End Class

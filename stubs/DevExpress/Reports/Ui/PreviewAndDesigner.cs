@@ -80,7 +80,7 @@ namespace DevExpress.XtraReports.UserDesigner
     public class RecentlyUsedItemsComboBox : DevExpress.XtraEditors.Repository.RepositoryItemComboBox { }
 
     /// <summary>Shows the open report as a tree of bands and controls beside a property grid.</summary>
-    public class XRDesignPanel : Panel
+    public class XRDesignPanel : Panel, System.ComponentModel.ISupportInitialize
     {
         readonly TreeView tree = new TreeView { Dock = DockStyle.Left, Width = 260, HideSelection = false };
         readonly PropertyGrid grid = new PropertyGrid { Dock = DockStyle.Fill };
@@ -95,6 +95,8 @@ namespace DevExpress.XtraReports.UserDesigner
 
         public XtraReport Report { get; private set; }
         public ReportState ReportState { get; set; }
+        public void BeginInit() { }
+        public void EndInit() { }
 
         public void OpenReport(XtraReport report)
         {

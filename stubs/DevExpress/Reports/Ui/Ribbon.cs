@@ -32,7 +32,7 @@ namespace DevExpress.XtraReports.UserDesigner
         public System.Drawing.Image Glyph { get; set; }
     }
 
-    public class XRDesignRibbonController : Component
+    public class XRDesignRibbonController : Component, ISupportInitialize
     {
         public XRDesignRibbonController() { }
         public XRDesignRibbonController(IContainer container) { container?.Add(this); }
@@ -40,5 +40,7 @@ namespace DevExpress.XtraReports.UserDesigner
         public DevExpress.XtraBars.Ribbon.RibbonStatusBar RibbonStatusBar { get; set; }
         public XRDesignDockManager XRDesignDockManager { get; set; }
         public XRDesignPanel XRDesignPanel { get; set; }
+        public void BeginInit() { }
+        public void EndInit() { }
     }
 }
