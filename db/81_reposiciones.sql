@@ -79,7 +79,7 @@ SELECT setval(pg_get_serial_sequence('mb_demo.reposicion_local', 'idlocal'), 10)
 -- The distribution centre's warehouses of fabrics (510) and supplies (511) that the fabric and supplies requirement
 -- (Tran_Requerimiento_Kardex_Edit_TRF) names by id as the origin of a local other than the code's own CD (31).
 INSERT INTO mb_demo.almacen (idalmacen, almacen, abreviado, codigo_almacen, idempresa, idsucursal, flag_cd, flag_tela, flag_suministro) VALUES
-    (510, 'ALMACEN CD TELAS', 'CD-TEL', '510', 1, 1, 'S', 'S', 'N'), (511, 'ALMACEN CD SUMINISTROS', 'CD-SUM', '511', 1, 1, 'S', 'N', 'S') ON CONFLICT DO NOTHING;
+    (510, 'CD TELAS', 'CD-TEL', '510', 1, 1, 'S', 'S', 'N'), (511, 'CD SUMINISTROS', 'CD-SUM', '511', 1, 1, 'S', 'N', 'S') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.almacen_empresa (idalmacen, idempresa) SELECT a.idalmacen, 1 FROM mb_demo.almacen a WHERE a.idalmacen IN (510, 511)
     AND NOT EXISTS (SELECT 1 FROM mb_demo.almacen_empresa x WHERE x.idalmacen = a.idalmacen);
 INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT a.idalmacen, m.idmovimiento FROM mb_demo.almacen a, mb_demo.almacen_movimiento m
