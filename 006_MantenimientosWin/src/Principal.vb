@@ -19,7 +19,22 @@ Public Module Arranque
         General.TB_Estados = Estado_BL.Listar_Todos()
         General.TB_Acceso = UsuarioBL.Listar_Accesos(ConfigurationManager.AppSettings("usuario_id"))
         AddHandler Application.ThreadException, AddressOf MostrarError
+        AddHandler Application.Idle, AddressOf Reactivar
         Application.Run(New Principal)
+        RemoveHandler Application.Idle, AddressOf Reactivar
+    End Sub
+
+    ''' <summary>
+    ''' Mono disables the other windows before it shows a modal dialog and enables them only when the dialog's loop ends,
+    ''' so a dialog that fails while it is shown (ShowDialog throws) leaves them disabled; .NET Framework enables them
+    ''' again in any case. Once no modal dialog is open, the windows are enabled again.
+    ''' </summary>
+    Public Sub Reactivar(sender As Object, e As EventArgs)
+        Dim ventanas = Application.OpenForms.Cast(Of Form)().ToList()
+        If ventanas.All(Function(f) f.Enabled) OrElse ventanas.Any(Function(f) f.Modal AndAlso f.Visible) Then Return
+        For Each ventana In ventanas.Where(Function(f) f.TopLevel)
+            ventana.Enabled = True
+        Next
     End Sub
 
     ''' <summary>
@@ -115,6 +130,13 @@ Public Class Principal
         Select Case pantalla.GetType().Name
             Case "TipoCambioEdit"
                 pantalla.Nuevo = True
+            Case "ReposicionesTipoEdit"
+                pantalla.flag_nuevo = True
+            Case "SaldosInicialesEdit"
+                ' A new balance (an empty product) unless one of the saved ones is chosen; its year and warehouse are set before the product.
+                pantalla.Anio = Now.Year
+                pantalla.Codigo_Producto = ""
+                Return Elegir(pantalla, Busqueda.SaldosIniciales, True)
             Case "Usuario_Edit"
                 pantalla.IDRegistro = Nothing
             Case "Man_Producto"
@@ -127,6 +149,8 @@ Public Class Principal
                 Return Elegir(pantalla, Busqueda.CentrosCosto, False)
             Case "Tran_Cuenta_Partida_Concepto"
                 pantalla.Anio = Now.Year
+            Case "Tran_Documento_Recepcion_Compra_No_Registrado"
+                pantalla.IGV = Parametro_BL.Obtener_Variable(Now.Year, Now.Month, "tasa_igv")
             Case "VentaTortevexDet"
                 pantalla.fecha = Now.ToShortDateString()
                 pantalla.idsucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))
@@ -157,6 +181,7 @@ Public Class Principal
         DocumentosPorCobrar = 9502
         Ventas = 9503
         CentrosCosto = 9504
+        SaldosIniciales = 9505
     End Enum
 
     ''' <summary>

@@ -24,7 +24,7 @@ Public Class DocumentoVenta_BL
         "d.flag_consignacion, d.flag_dscto_preferencial, d.idliquidacion, COALESCE(d.codigo_unimed_sunat, 'NIU') AS codigo_unimed_sunat, d.codigogs1 AS codigoGS1, " &
         "p.codigo_padre, COALESCE(p.codigo_amarre, '') AS codigo_amarre, p.flag_no_kardex, p.flag_donacion, p.codigotemporada AS TemporadaIdItem, 0 AS TipoCompraIdItem, d.precio_unitario_real AS Precio, " &
         "CAST(0 AS numeric(18,4)) AS Oferta, d.porcentaje_descuento AS Dscto, d.porcentaje_descuento, d.porcentaje_descuento AS porc_descuento_back, CAST('N' AS varchar(1)) AS flag_dscto, " &
-        "d.costo_unitario AS costo_movimientod, d.costo_unitario AS costo_unitariod, CASE WHEN d.flag_inafecto = 'S' THEN '0' ELSE '1' END AS flag_igv, CAST(0 AS numeric(18,4)) AS stock, CAST(NULL AS numeric(18,4)) AS stock_fecha, " &
+        "d.costo_unitario AS costo_movimientod, d.costo_unitario AS costo_unitariod, CASE WHEN d.flag_inafecto = 'S' THEN '0' ELSE '1' END AS flag_igv, CAST(0 AS numeric(18,4)) AS stock, CAST(0 AS numeric(18,4)) AS stock_fecha, " &
         "CAST('NO' AS varchar(2)) AS ""En Oferta"", CAST(0 AS numeric(18,2)) AS ImporteDscto, CAST('' AS varchar(250)) AS glosa_descuento1, CAST('' AS varchar(250)) AS glosa_descuento2, " &
         "0 AS P_2X1, 0 AS P_3X1, 0 AS P_4X1, 0 AS P_3X2, 0 AS P_4X2, 0 AS P_4X3, CAST(0 AS numeric(18,2)) AS total_afecto, CAST(0 AS numeric(18,2)) AS total_inafecto, CAST(NULL AS varchar(1)) AS PrecioEditado, " &
         "CAST('' AS varchar(2)) AS PRO_2x1, CAST('' AS varchar(2)) AS PRO_3x1, CAST('' AS varchar(2)) AS PRO_3x2, CAST('' AS varchar(2)) AS PRO_4x1, " &
@@ -305,11 +305,13 @@ Public Class DocumentoVenta_BL
         Return Datos.Tabla(Movimientos & " WHERE m.idtransaccion = @id ORDER BY m.secuencia_movimiento", "@id", CInt(Val(If(Idtransaccion, 0))))
     End Function
 
-    ''' <summary>The instalments of the credit sale falling due up to the collection date.</summary>
+    ''' <summary>The payments of the credit sale's collection of that day (movimiento_documento, not annulled): form, currency and
+    ''' amount, importe_total in soles as its posting (ContabilizarVentasCredito) debits it.</summary>
     Public Shared Function traerMovimientosPorIDCredito(ByVal Idtransaccion As Object, ByVal Fecha_Cobranza As Object) As DataTable
-        Return Datos.Tabla("SELECT q.idtransaccion, q.secuencia_movimiento, q.cuota, q.fecha, q.glosa, q.codigo_moneda, q.tipo_cambio, q.importe, q.codigo_forma_pagoventa, " &
-                           "f.forma_pagoventa, f.cuenta, q.flag_cancelado FROM movimiento_caja_venta_cuotas q LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = q.codigo_forma_pagoventa " &
-                           "WHERE q.idtransaccion = @id AND (CAST(@f AS timestamp) IS NULL OR q.fecha <= @f) ORDER BY q.secuencia_movimiento, q.cuota", "@id", CInt(Val(If(Idtransaccion, 0))), "@f", Fecha(Fecha_Cobranza))
+        Return Datos.Tabla("SELECT q.idtransaccion, q.movimiento, q.fecha_cobranza AS fecha, q.glosa, q.codigo_moneda, q.tipo_cambio, q.importe, q.importe_mn AS importe_total, " &
+                           "q.codigo_forma_pagoventa, f.forma_pagoventa, f.cuenta FROM movimiento_documento q LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = q.codigo_forma_pagoventa " &
+                           "WHERE q.idtransaccion = @id AND q.codigo_estado <> '05' AND (CAST(@f AS timestamp) IS NULL OR CAST(q.fecha_cobranza AS date) = CAST(@f AS date)) ORDER BY q.movimiento",
+                           "@id", CInt(Val(If(Idtransaccion, 0))), "@f", Fecha(Fecha_Cobranza))
     End Function
 
     ' ---- shared with the other sales classes
