@@ -36,14 +36,15 @@ namespace DevExpress.XtraEditors
             base.OnFormClosed(e);
             var c = focusBefore;
             focusBefore = null;
-            if (c != null) GiveFocusBack(c);
+            if (c != null) GiveFocusBack(c, 20);
         }
 
-        /// <summary>Once the dialog's own message loop has ended (its owner is disabled until then).</summary>
-        void GiveFocusBack(Control c)
+        /// <summary>Once the dialog's own message loop has ended (its owner is disabled until then); a loop still held
+        /// by a dialog it opened is not waited for.</summary>
+        void GiveFocusBack(Control c, int tries)
         {
             if (c.IsDisposed || !c.IsHandleCreated) return;
-            if (Modal) c.BeginInvoke((Action)(() => GiveFocusBack(c)));
+            if (Modal) { if (tries > 0) c.BeginInvoke((Action)(() => GiveFocusBack(c, tries - 1))); }
             else if (c.CanFocus) c.Focus();
         }
 

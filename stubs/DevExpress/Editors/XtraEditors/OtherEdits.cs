@@ -114,7 +114,7 @@ namespace DevExpress.XtraEditors
             var need = new int[cols];
             for (int i = 0; i < n; i++)
                 need[i % cols] = Math.Max(need[i % cols], TextRenderer.MeasureText(buttons[i].Text, buttons[i].Font).Width + 20);
-            int share = (area.Width - need.Sum()) / cols, x = 1;
+            int share = (int)Math.Floor((area.Width - need.Sum()) / (double)cols), x = 1;
             var left = new int[cols];
             for (int j = 0; j < cols; j++) { left[j] = x; x += Math.Max(20, need[j] + share); }
             for (int i = 0; i < n; i++)
