@@ -51,6 +51,8 @@ CREATE TABLE IF NOT EXISTS mb_demo.pedido_detalle (
     precio_publico numeric(18,4) DEFAULT 0, porcentaje_descuento numeric(18,4) DEFAULT 0, descuento numeric(18,2) DEFAULT 0, porcentaje_impuesto numeric(18,2) DEFAULT 0,
     importe numeric(18,2) DEFAULT 0, importe_neto numeric(18,2) DEFAULT 0, importe_impuesto numeric(18,2) DEFAULT 0, importe_total numeric(18,2) DEFAULT 0,
     flag_inafecto varchar(1) DEFAULT 'N', flag_gasto_envio varchar(1) DEFAULT 'N', obs varchar(250), codigo_estado varchar(2) DEFAULT '01', PRIMARY KEY (idpedido, secuencia));
+-- An approved order invoiced in part is partly attended (37), in full attended (10, CERRADO).
+INSERT INTO mb_demo.estado (codigo_estado, estado, abreviado) VALUES ('37', 'PARCIAL ATENDIDO', 'PAR') ON CONFLICT (codigo_estado) DO NOTHING;
 CREATE TABLE IF NOT EXISTS mb_demo.pedido_movimiento (
     idpedido int NOT NULL, movimiento int NOT NULL, fecha timestamp, codigo_forma_pagoventa varchar(3), codigo_moneda varchar(2), importe numeric(18,2) DEFAULT 0,
     importe_mn numeric(18,2) DEFAULT 0, importe_me numeric(18,2) DEFAULT 0, tipo_cambio numeric(18,4) DEFAULT 0, codigo_banco varchar(10), cuenta_banco varchar(30),

@@ -19,3 +19,11 @@ SELECT setval(pg_get_serial_sequence('mb_demo.m_sucursales', 'idsucursal'), GREA
 INSERT INTO mb_demo.documento_serie (codigo_documento, numero_serie, serie, idsucursal, idempresa, numero_actual, numero_items, abreviado, flag_predeterminado, tipo_impresion, codigo_estado) VALUES
     ('001', 2, 'F002', 2, 1, 0, 30, 'FAC', 'S', 'A4', '01'), ('003', 2, 'B002', 2, 1, 0, 30, 'BOL', 'S', 'A4', '01'),
     ('005', 2, 'T002', 2, 1, 0, 30, 'GR', 'S', 'A4', '01') ON CONFLICT DO NOTHING;
+-- The Tortevex customer (774, the id its import and settlement screens name) and its stores: each store's code in the
+-- Tortevex files (sucursal_tortevex) and the warehouse that holds its stock (0: none).
+ALTER TABLE mb_demo.persona_local ADD COLUMN IF NOT EXISTS codigo varchar(20), ADD COLUMN IF NOT EXISTS idalmacen int DEFAULT 0;
+INSERT INTO mb_demo.persona (idpersona, persona, tipo_identidad, numero_identidad, direccion, flag_pnatural, flag_multiple, codigo_forpag) VALUES
+    (774, 'TORTEVEX S.A.', '01', '20100070970', 'AV. PETIT THOUARS 4350, MIRAFLORES', 'N', 'N', '003') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.persona_tipo (idpersona, tipo) VALUES (774, 1) ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.persona_local (idpersona, secuencia, agencia, direccion, codigo, idalmacen) VALUES
+    (774, 1, 'TORTEVEX SAN ISIDRO', 'AV. JAVIER PRADO 2000, SAN ISIDRO', '001', 2), (774, 2, 'TORTEVEX MIRAFLORES', 'AV. LARCO 500, MIRAFLORES', '002', 0) ON CONFLICT DO NOTHING;

@@ -235,17 +235,17 @@ Partial Public Class FacturarGuias
                     ' amount to two decimals.
                     If chIncluyeIGV.EditValue = "N" Then
 
-                        ' For order type 7 the subtotal is taken from the rounded total and tax is
-                        ' the remainder, so subtotal plus tax equals the total. In the other
-                        ' branch, tax is computed from the already-rounded subtotal.
+                        ' For order type 7 the subtotal is taken from the rounded total, in the
+                        ' other branch it is rounded; in both the tax is the remainder, so subtotal
+                        ' plus tax equals the total.
                         If idpedido_tipo = 7 Then
                             Detalle.Importe_Total = Format(fila("importe"), "n")
                             Detalle.Importe_SubTotal = Detalle.Importe_Total / (1 + (IGV / 100))
                             Detalle.Importe_Impuesto = Detalle.Importe_Total - Detalle.Importe_SubTotal
                         Else
                             Detalle.Importe_SubTotal = Format(fila("importe") / (1 + (IGV / 100)), "n")
-                            Detalle.Importe_Impuesto = Detalle.Importe_SubTotal * IGV / 100
                             Detalle.Importe_Total = Format(fila("importe"), "n")
+                            Detalle.Importe_Impuesto = Detalle.Importe_Total - Detalle.Importe_SubTotal
                         End If
 
                     Else

@@ -241,8 +241,8 @@ Partial Public Class FacturarPedidos
             TBDet.Columns.Add("atender_ahora", GetType(Decimal))
             For Each DR As DataRow In TBDet.Rows
 
-                ' Each line starts by serving its full ordered quantity.
-                DR("atender_ahora") = DR("cantidad")
+                ' Each line starts by serving what is left of it: ordered less invoiced and dispatched.
+                DR("atender_ahora") = DR("cantidad") - DR("cantidad_atendida") - DR("atendido_almacen")
 
             Next
             TBDet.AcceptChanges()

@@ -6,10 +6,10 @@ Partial Public Class FacturarPedidos
     Public Sub verDetalleInicio()
         Try
             TBDet = BL.traerDetallePorId(CInt(gvPrincipal.GetFocusedRowCellValue("idpedido")))
-            ' Each line's quantity to deliver now starts at the full ordered amount.
+            ' Each line's quantity to deliver now starts at what is left of it (ordered less invoiced and dispatched).
             TBDet.Columns.Add("atender_ahora", GetType(Decimal))
             For Each dw As DataRow In TBDet.Rows
-                dw("atender_ahora") = dw("cantidad")
+                dw("atender_ahora") = dw("cantidad") - dw("cantidad_atendida") - dw("atendido_almacen")
             Next
             ' Accepting changes leaves the defaulted rows Unchanged, so the prefilled quantities
             ' are not treated as user edits.

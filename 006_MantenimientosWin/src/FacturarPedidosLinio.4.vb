@@ -13,11 +13,11 @@ Partial Public Class FacturarPedidosLinio
             ' thrown, and verdetalleFin reports them on the UI thread.
             TBDet = BL.traerDetallePorId(CInt(gvPrincipal.GetFocusedRowCellValue("idpedido")))
 
-            ' The amount to bill now defaults to each line's full quantity.
+            ' The amount to bill now defaults to what is left of each line (ordered less invoiced and dispatched).
             TBDet.Columns.Add("atender_ahora", GetType(Decimal))
 
             For Each r As DataRow In TBDet.Rows
-                r("atender_ahora") = r("cantidad")
+                r("atender_ahora") = r("cantidad") - r("cantidad_atendida") - r("atendido_almacen")
             Next
 
             ' Marks the prefilled quantities as original values, so the rows do not start out as

@@ -265,12 +265,12 @@ Partial Public Class GeneraDocMasivos
     Sub verDetalleInicio()
         Try
             TBDet = BL.traerDetallePorId(gvPrincipal.GetFocusedRowCellValue("idpedido"))
-            ' atender_ahora starts at the full ordered quantity, so cantidad 10 gives
-            ' atender_ahora 10. AcceptChanges marks every row Unchanged, so only later edits in
+            ' atender_ahora starts at what is left of the line, so cantidad 10 with 6 invoiced gives
+            ' atender_ahora 4. AcceptChanges marks every row Unchanged, so only later edits in
             ' the grid count as modifications.
             TBDet.Columns.Add("atender_ahora", GetType(Decimal))
             For Each dw As DataRow In TBDet.Rows
-                dw.Item("atender_ahora") = dw.Item("cantidad")
+                dw.Item("atender_ahora") = dw.Item("cantidad") - dw.Item("cantidad_atendida") - dw.Item("atendido_almacen")
             Next
             TBDet.AcceptChanges()
         Catch ex As Exception

@@ -124,10 +124,10 @@ Partial Public Class Man_Cliente_Edit
             Me.txtApePaterno.Visible = False
             Me.txtApeMaterno.Visible = False
             Me.txtNombre.Visible = False
-            ' For a company both checks are cleared. Their CheckedChanged handlers then disable
-            ' txtEmail and deFechaNacimiento when the unchecked value is not "S".
+            ' For a company the mailing check is cleared and "No desea registrar cumpleaños" is ticked
+            ' ("N": a company has no birthday), so its handler disables and empties deFechaNacimiento.
             chkNoMailing.Checked = False
-            chkNoCumple.Checked = False
+            chkNoCumple.Checked = True
         End If
     End Sub
 

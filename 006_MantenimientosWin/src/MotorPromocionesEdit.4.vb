@@ -148,18 +148,18 @@ Partial Public Class MotorPromocionesEdit
             TBParametrosCaracteristicas = BL.TraerParametrosCaracteristicas(Id, PARAMETRO_ID)
 
 
-            ' Each VALOR is looked up among the season codes first and then among the product-type
-            ' codes. A value that matches a season never marks a product type.
+            ' Each VALOR (the IDITEM that Grabar stores) is looked up among the season items first and then
+            ' among the product-type items. A value that matches a season never marks a product type.
             For Each dr2 As DataRow In TBParametrosCaracteristicas.Rows
 
                 Dim TEM As DataRow = TBTemporadas.AsEnumerable.FirstOrDefault(Function(x) _
-                 x("CODIGO_TEMPORADA") = dr2("VALOR"))
+                 x("IDITEM") = dr2("VALOR"))
 
                 If Not IsNothing(TEM) Then
                     TEM("ACTIVO") = True
                 Else
                     Dim TIP As DataRow = TBTipoProducto.AsEnumerable.FirstOrDefault(Function(x) _
-                          x("CODIGO_TIPO") = dr2("VALOR"))
+                          x("IDITEM") = dr2("VALOR"))
 
                     If Not IsNothing(TIP) Then
                         TIP("ACTIVO") = True

@@ -86,6 +86,7 @@ Partial Public Class PedidosEdit
                 detalle.CODIGO_PRODUCTO = row("codigo_producto")
                 detalle.CODIGO_ESTADO = "01"
                 detalle.IMPORTE = row("importe")
+                detalle.IMPORTE_TOTAL = row("importe_total")
                 detalle.SKU_CLIENTE = row("sku_cliente")
                 detalle.CANTIDAD_ATENDIDA = row("cantidad_atendida")
                 ' idempresa is only filled for the consolidated credentials when a product is

@@ -413,6 +413,7 @@ Partial Class Tran_Documento_Venta_Edit
         Me.rgDocumentoAlmacen.Location = New System.Drawing.Point(363, 124)
         Me.rgDocumentoAlmacen.Name = "rgDocumentoAlmacen"
         Me.rgDocumentoAlmacen.Size = New System.Drawing.Size(150, 22)
+        Me.rgDocumentoAlmacen.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("005", "Guia de Remision"), New DevExpress.XtraEditors.Controls.RadioGroupItem("008", "Salida de Mercaderia")})
         Me.lbldocumentosAlmacen.Location = New System.Drawing.Point(265, 127)
         Me.lbldocumentosAlmacen.Name = "lbldocumentosAlmacen"
         Me.lbldocumentosAlmacen.Size = New System.Drawing.Size(95, 20)

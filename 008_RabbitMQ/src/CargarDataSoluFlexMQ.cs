@@ -31,6 +31,7 @@ namespace RabbitMQ
             var cliente = o["customer"] ?? new JObject();
             var envio = o["shipping_address"] ?? new JObject();
             decimal total = Num(o["total_price"]), impuesto = Num(o["total_tax"]);
+            string documento = (string)(o["billing_address"] ?? new JObject())["company"];
             var be = new Pedidos_BE
             {
                 IDEMPRESA = Entero(ConfigurationManager.AppSettings["idempresa"]),
@@ -51,7 +52,10 @@ namespace RabbitMQ
                 DIRECCION_ENTREGA = ((string)envio["address1"] + " " + (string)envio["city"]).Trim(),
                 PAYMENT_GATEWAY = (string)o["gateway"],
                 IDPEDIDO_TIPO = Primero(new Pedidos_BL().listarTodosTipo().Select("descripcion = 'E-COMMERCE'"), "idpedido_tipo"),
-                IDPERSONA = Cliente((string)(o["billing_address"] ?? new JObject())["company"]),
+                IDPERSONA = Cliente(documento),
+                // Paid on the web (cash); invoiced (factura) to a RUC of 11 digits, else a receipt (boleta).
+                CODIGO_FORPAG = "001",
+                CODIGO_DOCUMENTO_GENERAR = (documento ?? "").Trim().Length == 11 ? "001" : "003",
                 IDALMACEN = Primero(Almacen_BL.Lista_CB_Externo(false, " a.almacen like '% on web%' AND A.IDALMACEN IN ( SELECT X1.IDALMACEN FROM M_SUCURSALES X1 WITH (NOLOCK) WHERE X1.IDTIPO_SUCURSAL = 9 ) ", 0).Select(), "idalmacen"),
                 Detalles = new List<Pedidos_BE.DetalleBE>()
             };

@@ -37,9 +37,9 @@ Public Class ParametrosPuntos_BL
         Return traerPorID(Datos.IdEmpresa())
     End Function
 
-    ''' <summary>Every branch, ok set where the company's settings apply.</summary>
+    ''' <summary>The branches where the company's settings apply (the screen ticks each one returned).</summary>
     Public Function traerSucursales() As DataTable
-        Return Datos.Tabla("SELECT s.idsucursal, s.sucursal, (x.idsucursal IS NOT NULL) AS ok FROM m_sucursales s LEFT JOIN parametros_puntos_sucursal x ON x.idsucursal = s.idsucursal " &
+        Return Datos.Tabla("SELECT s.idsucursal, s.sucursal, TRUE AS ok FROM m_sucursales s JOIN parametros_puntos_sucursal x ON x.idsucursal = s.idsucursal " &
                            "AND x.idparametro = (SELECT MIN(idparametro) FROM parametros_puntos WHERE idempresa = @e) ORDER BY s.idsucursal", "@e", Datos.IdEmpresa())
     End Function
 

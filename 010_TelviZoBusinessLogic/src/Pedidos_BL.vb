@@ -16,8 +16,10 @@ Public Class Pedidos_BL
         "LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN pedido_tipo t ON t.idpedido_tipo = a.idpedido_tipo " &
         "LEFT JOIN persona_local l ON l.idpersona = a.idpersona AND l.secuencia = a.idlocal WHERE 1 = 1"
 
-    Private Const Detalle As String = "SELECT a.idpedido, a.secuencia, a.codigo_padre, a.codigo_producto, COALESCE(a.producto, pr.producto) AS producto, COALESCE(a.sku_cliente, '') AS sku_cliente, " &
-        "a.cantidad, a.cantidad_atendida, a.cantidad_atendida AS atendido_almacen, a.precio_unitario, a.precio_bruto, a.precio_publico, a.porcentaje_descuento, a.descuento, " &
+    ' FacturarGuiasMasiva reads the unit price by position, as the fifth column.
+    Private Const Detalle As String = "SELECT a.idpedido, a.secuencia, a.codigo_padre, a.codigo_producto, a.precio_unitario, COALESCE(a.producto, pr.producto) AS producto, COALESCE(a.sku_cliente, '') AS sku_cliente, " &
+        "a.cantidad, a.cantidad_atendida, COALESCE((SELECT SUM(x.cantidad - x.cantidad_facturada) FROM detalle_kardex x JOIN kardex k ON k.idkardex = x.idkardex WHERE x.idpedido = a.idpedido " &
+        "AND x.codigo_producto = a.codigo_producto AND k.tipo_movimiento = 'S' AND k.codigo_estado <> '05'), 0) AS atendido_almacen, a.precio_bruto, a.precio_publico, a.porcentaje_descuento, a.descuento, " &
         "a.porcentaje_impuesto, a.importe, a.importe AS importes, a.importe_neto, a.importe_impuesto, a.importe_total, a.flag_inafecto, 'N' AS flag_titulo, 0 AS idoferta, 0 AS precio_titulo, " &
         "COALESCE(a.obs, '') AS obs, a.flag_gasto_envio, a.codigo_estado, pr.codigo_unimed, pr.codigo_unimed AS unidad_medida, (SELECT u.codigo_tributario FROM unidad_medida u WHERE u.codigo_unimed = pr.codigo_unimed) AS codigo_sunat, b.idempresa, b.idsucursal, b.idalmacen, 0 AS tipo_interface, " &
         "a.cantidad + COALESCE((SELECT SUM(s.saldo) FROM almacen_saldo s WHERE s.codigo_producto = a.codigo_producto AND s.idalmacen = b.idalmacen), 0) AS ""StockDisponible"" " &

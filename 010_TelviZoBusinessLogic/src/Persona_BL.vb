@@ -247,10 +247,10 @@ Public Class Persona_BL
                            "@id", CInt(Val(If(IdPersona, 0))))
     End Function
 
-    ''' <summary>Delivery places of the customer (0: every customer's).</summary>
+    ''' <summary>Delivery places (stores) of the customer (0: every customer's), as idlocal/nombre_local for the order screens, with the store's code in the customer's files and its warehouse.</summary>
     Public Shared Function traerLocales(ByVal IdPersona As Integer) As DataTable
-        Return Datos.Tabla("SELECT secuencia, idpersona, numero_identidad, agencia, direccion, departamento, provincia, distrito, zona, idagencia, idzona, ubigeo, observacion " &
-                           "FROM persona_local WHERE (@id = 0 OR idpersona = @id) ORDER BY idpersona, secuencia", "@id", IdPersona)
+        Return Datos.Tabla("SELECT secuencia, idpersona, numero_identidad, agencia, direccion, departamento, provincia, distrito, zona, idagencia, idzona, ubigeo, observacion, " &
+                           "secuencia AS idlocal, agencia AS nombre_local, codigo, COALESCE(idalmacen, 0) AS idalmacen FROM persona_local WHERE (@id = 0 OR idpersona = @id) ORDER BY idpersona, secuencia", "@id", IdPersona)
     End Function
 
 #End Region
