@@ -173,9 +173,9 @@ Partial Public Class MotorPromocionesEdit
         'SUCURSALES
         TBSucursales = BL.TraerSucursales(Id)
         For Each dr As DataRow In TBSucursales.AsEnumerable
-            ' Branches not present in the branch list are ignored.
+            ' Branches not present in the branch list are ignored; both lists name the branch by IDSUCURSAL.
             Dim Su As DataRow = TBListaSucursales.AsEnumerable.FirstOrDefault(Function(x) _
-                            x("CODIGO_SUCURSAL") = dr("CODIGO_SUCURSAL"))
+                            x("IDSUCURSAL") = dr("IDSUCURSAL"))
 
             If Not IsNothing(Su) Then
                 Su("ACTIVO") = True
@@ -230,7 +230,7 @@ Partial Public Class MotorPromocionesEdit
         For Each dr As DataRow In TBFormaPago.Rows
             ' Payment methods not present in the list are ignored.
             Dim FP As DataRow = TBListaFormaPago.AsEnumerable.FirstOrDefault(Function(x) _
-                            x("CODIGO_FORMA") = dr("CODIGO_FORMA"))
+                            x("CODIGO_FORMA_PAGOVENTA") = dr("CODIGO_FORMA_PAGOVENTA"))
 
             If Not IsNothing(FP) Then
                 FP("ACTIVO") = True
@@ -241,9 +241,9 @@ Partial Public Class MotorPromocionesEdit
         'MARCAS
         TBMarcas = BL.TraerMarcas(Id)
         For Each dr As DataRow In TBMarcas.AsEnumerable
-            ' Brands are matched on CODIGO_PA, and codes not in the list are ignored.
+            ' Brands are matched on CODIGO_MARCA (what Grabar stores), and codes not in the list are ignored.
             Dim MA As DataRow = TBListaMarcas.AsEnumerable.FirstOrDefault(Function(x) _
-                            x("CODIGO_PA") = dr("CODIGO_PA"))
+                            x("CODIGO_MARCA") = dr("CODIGO_MARCA"))
 
             If Not IsNothing(MA) Then
                 MA("ACTIVO") = True

@@ -91,6 +91,8 @@ Public Class PantallasKTests
                 ' The goods leave the web warehouse on a guide, and the guide's series moves on to its number.
                 Assert.Equal(3D, CDec(Ejecutar("SELECT d.cantidad FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idtransaccion = @t AND k.codigo_documento = '005' AND k.idalmacen = 91", "@t", idt)))
                 Assert.Equal(guia, CInt(Ejecutar("SELECT s.numero_actual FROM documento_serie s JOIN kardex k ON k.codigo_documento = s.codigo_documento AND k.numero_serie = s.numero_serie WHERE k.idtransaccion = @t", "@t", idt)))
+                ' The guide is invoiced with the invoice that made it: Facturar Guías does not offer it again.
+                Assert.Equal(0, Kardex_BL.salidasPorFacturar(0, "a.idtransaccion = " & CInt(idt)).Rows.Count)
             End Using
         Finally
             If idt IsNot Nothing Then

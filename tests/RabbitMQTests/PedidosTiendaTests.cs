@@ -45,6 +45,9 @@ namespace RabbitMQTests
             Assert.Equal("20601234565", Pedido(numero, "(SELECT p.numero_identidad FROM persona p WHERE p.idpersona = pedido.idpersona)"));
             Assert.Equal(5.00m, Convert.ToDecimal(Pedido(numero, "(SELECT d.precio_publico FROM pedido_detalle d WHERE d.idpedido = pedido.idpedido)"))); // the price Facturar Pedidos bills
             Assert.Equal("ALMACEN ON WEB", Pedido(numero, "(SELECT x.almacen FROM almacen x WHERE x.idalmacen = pedido.idalmacen)"));
+            // Paid on the web, invoiced to the company's RUC: Facturar Pedidos reads both when the order is clicked.
+            Assert.Equal("001", Pedido(numero, "codigo_forpag"));
+            Assert.Equal("001", Pedido(numero, "codigo_documento_generar"));
 
             // A pedidos_down message (fields by position, no line_items) is not a store's order.
             string otro = (DateTime.Now.Ticks % 100000000 + 1).ToString();

@@ -1,0 +1,153 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Mantenimientos.Win
+Imports TelviZo.BusinessLogic
+
+''' <summary>Invoicing approved orders in part and in full (FacturarPedidos), the Tortevex import, reopening a promotion, the points
+''' settings' branches and editing a company customer.</summary>
+Public Class PantallasComercialPedidosTests
+
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
+    Private Shared Sub Esperar(pantalla As Form, hasta As Func(Of Boolean))
+        Dim limite = Now.AddSeconds(20)
+        While Not hasta() AndAlso Now < limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        End While
+    End Sub
+
+    ''' <summary>Opens the approved web order in FacturarPedidos, serves the quantities given (Nothing: what is offered) and invoices them.</summary>
+    Private Shared Function Facturar(idpedido As Integer, ParamArray atender() As Object) As DataTable
+        Using pantalla As New FacturarPedidos
+            pantalla.Show()
+            Dim tb = New Pedidos_BL().TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & idpedido)
+            pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+            Ctl(pantalla, "gcPrincipal").DataSource = tb
+            pantalla.verDetalle()
+            Esperar(pantalla, Function() Ctl(pantalla, "gvDetalle").RowCount > 0)
+            Dim det = DirectCast(pantalla.GetType().GetField("TBDet", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable).Copy()
+            For i = 0 To atender.Length - 1
+                If atender(i) IsNot Nothing Then Ctl(pantalla, "gvDetalle").SetRowCellValue(i, "atender_ahora", atender(i))
+            Next
+            Ctl(pantalla, "busDocumento").Codigo = "001"
+            Ctl(pantalla, "cboMotivo").EditValue = "02"
+            Ctl(pantalla, "cbFormaPago").EditValue = "001"
+            pantalla.Grabar_Venta()
+            Return det
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub FacturarPedidosOfreceLoQueQuedaYElPedidoServidoSaleDeLaLista()
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 15, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2, .CODIGO_MONEDA = "01",
+            .CODIGO_FORPAG = "001", .IMPORTE_TOTAL = 295, .Detalles = New List(Of Pedidos_BE.DetalleBE)({
+                New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 3, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 177},
+                New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100002", .CANTIDAD = 2, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 118}})}
+        Dim BL As New Pedidos_BL
+        BL.nuevo(BE)
+        BL.envioAprobacion(BE.IDPEDIDO, "ADMIN")
+        BL.aprobarPedido(BE.IDPEDIDO, 0)
+        Try
+            ' One unit of the first line and the whole second line: the order is partly served.
+            Facturar(BE.IDPEDIDO, 1D, Nothing)
+            Assert.Equal("37", Ejecutar("SELECT codigo_estado FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO))
+            ' Offered again with only what is left, then invoiced: served in full, it leaves the list.
+            Dim det = Facturar(BE.IDPEDIDO)
+            Assert.Equal({2D, 0D}, det.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("atender_ahora"))).ToArray())
+            Assert.Equal("10", Ejecutar("SELECT codigo_estado FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO))
+            Assert.Equal(0, BL.TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & BE.IDPEDIDO).Rows.Count)
+        Finally
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PedidosTortevexProcesoCreaElPedidoDeLaTiendaConSusLineas()
+        Dim orden = CStr(Now.Ticks Mod 1000000000)
+        Using pantalla As New PedidosTortevexProceso
+            pantalla.Show()
+            Dim tb As New DataTable
+            For Each c In {"sucursal_tortevex", "sku", "codigo_producto"}
+                tb.Columns.Add(c, GetType(String))
+            Next
+            For Each c In {"cantidad", "precio_unitario", "precio_publico", "importe"}
+                tb.Columns.Add(c, GetType(Decimal))
+            Next
+            tb.Rows.Add("002", "A1", "1000100001", 2D, 50D, 59D, 100D)
+            tb.Rows.Add("002", "A2", "1000100002", 1D, 50D, 59D, 50D)
+            tb.Rows.Add("002", "A3", "2000100001", 3D, 50D, 59D, 150D)
+            pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+            Ctl(pantalla, "cbFormaPago").EditValue = "001"
+            Ctl(pantalla, "cbAlmacen").EditValue = 1
+            Ctl(pantalla, "txtOrdenCliente").EditValue = orden
+            pantalla.grabar()
+        End Using
+        Dim id = Ejecutar("SELECT idpedido FROM pedido WHERE orden_cliente = @o", "@o", orden)
+        Try
+            Assert.NotNull(id)
+            ' The order is the store's (Tortevex's store 002 is its second delivery place) and carries the three lines.
+            Assert.Equal(2, CInt(Ejecutar("SELECT idlocal FROM pedido WHERE idpedido = @p", "@p", id)))
+            Assert.Equal(3, CInt(Ejecutar("SELECT COUNT(*) FROM pedido_detalle WHERE idpedido = @p", "@p", id)))
+        Finally
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido IN (SELECT idpedido FROM pedido WHERE orden_cliente = @o)", "@o", orden)
+            Ejecutar("DELETE FROM pedido WHERE orden_cliente = @o", "@o", orden)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MotorPromocionesEditReabreSusTemporadasYSucursales()
+        Dim id = CInt(Ejecutar("INSERT INTO motor_promocion (idtipo_promocion, descripcion, fecha_inicio, fecha_fin) VALUES (1, 'PROMO I60', CURRENT_DATE, CURRENT_DATE + 1) RETURNING idmotor"))
+        Try
+            Ejecutar("INSERT INTO motor_promocion_parametro (idmotor, idmotor_parametro, flag_temporadas, flag_lista_negra, flag_lista_productos, flag_tipocompra, flag_tipo_compra, flag_lista_precio_oferta) " &
+                     "VALUES (@m, 1, 'S', 'N', 'N', 'N', 'N', 'N')", "@m", id)
+            Dim temporada = CInt(Ejecutar("SELECT MIN(i.iditem) FROM caracteristica c JOIN caracteristica_item i ON i.idcaracteristica = c.idcaracteristica WHERE c.identificador = 'TEMPORADAS' AND i.codigo_estado = '01'"))
+            Ejecutar("INSERT INTO motor_promocion_parametro_caracteristica (idmotor, idmotor_parametro, valor) VALUES (@m, 1, @v)", "@m", id, "@v", CStr(temporada))
+            Ejecutar("INSERT INTO motor_promocion_sucursal (idmotor, idempresa, idsucursal) VALUES (@m, 1, 2)", "@m", id)
+            Using pantalla As New MotorPromocionesEdit With {.Id = id}
+                pantalla.Show()
+                Dim temporadas = DirectCast(pantalla.GetType().GetField("TBTemporadas", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable)
+                Dim sucursales = DirectCast(pantalla.GetType().GetField("TBListaSucursales", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable)
+                Assert.Equal({temporada}, temporadas.Select("ACTIVO = True").Select(Function(r) CInt(r("IDITEM"))).ToArray())
+                Assert.Equal({2}, sucursales.Select("ACTIVO = True").Select(Function(r) CInt(r("IDSUCURSAL"))).ToArray())
+            End Using
+        Finally
+            For Each t In {"motor_promocion_sucursal", "motor_promocion_parametro_caracteristica", "motor_promocion_parametro", "motor_promocion"}
+                Ejecutar("DELETE FROM " & t & " WHERE idmotor = @m", "@m", id)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ParametrosPuntosMarcaSoloLasSucursalesEnlazadas()
+        Dim BL As New ParametrosPuntos_BL
+        Dim BE = BL.traerPorID(1)
+        Dim antes = BL.traerSucursales()
+        Try
+            BE.sucursales = New List(Of ParametrosPuntos_BE.SucursalesBE)({New ParametrosPuntos_BE.SucursalesBE With {.idsucursal = 1}})
+            If BE.idparametro = 0 Then BL.nuevo(BE) Else BL.actualizar(BE)
+            Using pantalla As New ParametrosPuntos
+                pantalla.Show()
+                Dim tb = DirectCast(Ctl(pantalla, "gcPrincipal").DataSource, DataTable)
+                Assert.Equal({1}, tb.Select("ok = True").Select(Function(r) CInt(r("idsucursal"))).ToArray())
+            End Using
+        Finally
+            BE.sucursales = antes.Rows.Cast(Of DataRow)().Select(Function(r) New ParametrosPuntos_BE.SucursalesBE With {.idsucursal = CInt(r("idsucursal"))}).ToList()
+            BL.actualizar(BE)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ManClienteEditNoPideCumpleanosAUnaEmpresa()
+        Using pantalla As New Man_Cliente_Edit With {.Id_Registro = 15}
+            pantalla.Show()
+            Assert.Equal("N", Ctl(pantalla, "chkNoCumple").EditValue)
+        End Using
+    End Sub
+
+End Class
