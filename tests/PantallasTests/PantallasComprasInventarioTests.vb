@@ -90,37 +90,59 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
-    ''' <summary>Requerimientos > Nuevo: the RQ document's series of the branch is offered, and a requirement of two lines is saved under it.</summary>
+    ''' <summary>Requerimientos > Nuevo: the RQ document's series of the branch is offered, and a requirement of two lines is saved under it;
+    ''' the series moves on to its number, which the next requirement follows.</summary>
     <Fact>
     Public Sub RequerimientoDeDosLineasSeGrabaConLaSerieDelDocumento()
         Dim glosa = "REQUERIMIENTO " & Now.Ticks
+        Using pantalla As New Tran_Requerimiento_Kardex_Edit
+            pantalla.Id_Registro = 0
+            pantalla.Show()
+            Ctl(pantalla, "busDocumento").Codigo = "RQ"
+            Ctl(pantalla, "busAreaTrabajo").Codigo = "02"
+            Ctl(pantalla, "busAlmacen").Codigo = "1"
+            Ctl(pantalla, "cboProveedores").Codigo = "2"
+            Ctl(pantalla, "txtComentario").EditValue = glosa
+            Lineas(pantalla, 2, "1000100001", "1000100002")
+            Confirmando(AddressOf pantalla.Grabar)
+        End Using
+        Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM requerimiento_kardex_detalle d JOIN requerimiento_kardex c ON c.idrequerimiento = d.idrequerimiento " &
+                                      "WHERE c.obs = @g AND c.codigo_documento = 'RQ' AND c.numero_serie = 1", "@g", glosa)))
+        Assert.Equal(CInt(Ejecutar("SELECT numero_documento FROM requerimiento_kardex WHERE obs = @g", "@g", glosa)),
+                     CInt(Ejecutar("SELECT numero_actual FROM documento_serie WHERE codigo_documento = 'RQ' AND numero_serie = 1")))
+    End Sub
+
+    ''' <summary>Solicitudes > Aprobar [F7] on a saved request: confirmed, the comment typed in its own dialog approves it
+    ''' with that comment (issue 62 item 1).</summary>
+    <Fact>
+    Public Sub SolicitudSeApruebaConElComentarioEscrito()
+        Dim id = Compra_Solicitud_BL.Nuevo(New Compra_Solicitud_BE With {.Fecha_Solicitud = Today, .Detalles = New List(Of Compra_Solicitud_BE.DetalleBE) From {
+                                           New Compra_Solicitud_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad_Solicitada = 2, .IdAlmacen = 1}}}, Nothing)
         Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub(s, e)
                                    For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
                                        f.Aceptar(True)
                                    Next
+                                   For Each f In Application.OpenForms.OfType(Of Motivo_Referencia).ToList()
+                                       Ctl(f, "txtReferencia").EditValue = "CONFORME"
+                                       f.Grabar()
+                                   Next
                                End Sub
             t.Start()
-            Using pantalla As New Tran_Requerimiento_Kardex_Edit
-                pantalla.Id_Registro = 0
+            General.TB_Estados = Estado_BL.Listar_Todos()
+            Using pantalla As New Tran_Solicitud
                 pantalla.Show()
-                Ctl(pantalla, "busDocumento").Codigo = "RQ"
-                Ctl(pantalla, "busAreaTrabajo").Codigo = "02"
-                Ctl(pantalla, "busAlmacen").Codigo = "1"
-                Ctl(pantalla, "cboProveedores").Codigo = "2"
-                Ctl(pantalla, "txtComentario").EditValue = glosa
-                Dim lineas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)
-                For Each p In {"1000100001", "1000100002"}
-                    Dim r = lineas.NewRow()
-                    r("codigo_producto") = p
-                    r("cantidad") = 2
-                    lineas.Rows.Add(r)
-                Next
-                pantalla.Grabar()
+                Dim vista = Ctl(pantalla, "GridView1"), limite = Now.AddSeconds(30)
+                Do
+                    Application.DoEvents()
+                Loop Until (vista.RowCount > 0 AndAlso Ctl(pantalla, "btnNuevo").Enabled) OrElse Now > limite
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idsolicitud")) = id)
+                pantalla.Aprobar()
             End Using
         End Using
-        Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM requerimiento_kardex_detalle d JOIN requerimiento_kardex c ON c.idrequerimiento = d.idrequerimiento " &
-                                      "WHERE c.obs = @g AND c.codigo_documento = 'RQ' AND c.numero_serie = 1", "@g", glosa)))
+        Dim BE = Compra_Solicitud_BL.Obtener_Cabecera(id)
+        Assert.Equal("S", BE.Flag_Aprobado)
+        Assert.Equal("CONFORME", BE.Obs_Aprobado)
     End Sub
 
 End Class

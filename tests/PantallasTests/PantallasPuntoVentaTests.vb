@@ -141,21 +141,13 @@ Public Class PantallasPuntoVentaTests
             Ctl(pantalla, "cbCaja").EditValue = cajas.Select("descripcion = 'CAJA 1 TIENDA DEMO'")(0)("indice")
             Ctl(pantalla, "txtNumeroOperacion").EditValue = "OP-42"
             Ctl(pantalla, "cboVendedor").Codigo = "3"
-            Using t As New Timer With {.Interval = 200}
-                AddHandler t.Tick, Sub()
-                                       For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
-                                           f.Aceptar(True)
-                                       Next
-                                   End Sub
-                t.Start()
-                Ctl(pantalla, "btnGuardar").PerformClick()
-            End Using
+            Confirmando(Sub() Ctl(pantalla, "btnGuardar").PerformClick())
         End Using
         Assert.Equal(150D, CDec(Ejecutar("SELECT importe FROM deposito_garantia WHERE glosa = @g AND idpersona = 15", "@g", glosa)))
     End Sub
 
     ''' <summary>The credit note of a sale (VentaRapidaNuevaNCLocal opened with the sale): the customer's panel, its lines and the four kinds
-    ''' of note; Imprimir records the note against the sale.</summary>
+    ''' of note; a quantity refused, then a valid one; Imprimir records the note against the sale.</summary>
     <Fact>
     Public Sub Nota_de_credito_de_una_venta_muestra_sus_lineas_y_se_graba()
         Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
@@ -169,7 +161,10 @@ Public Class PantallasPuntoVentaTests
             Assert.Equal(Venta.Producto, lineas.Rows(0)("codigo_producto"))
             Dim vista = Ctl(pantalla, "GridView2")
             vista.FocusedRowHandle = 0
+            ' A quantity above the balance is refused; the valid one typed after it is valued.
+            vista.SetFocusedRowCellValue("cantidad", 2)
             vista.SetFocusedRowCellValue("cantidad", 1)
+            Assert.Equal(59D, CDec(lineas.Rows(0)("importe_total")))
             ' The kind of document is asked in a dialog: the electronic credit note.
             Using t As New Timer With {.Interval = 200}
                 AddHandler t.Tick, Sub()
@@ -182,6 +177,10 @@ Public Class PantallasPuntoVentaTests
             End Using
         End Using
         Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion_referencia = @id AND flag_notacredito = 'S'", "@id", id)))
+        ' Its ticket carries the note's own number.
+        Dim documento = CStr(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion_referencia = @id", "@id", id))
+        Dim ticket = New DirectoryInfo(ConfigurationManager.AppSettings("ruta_impresion_pos")).GetFiles("ticket_*.prn").OrderBy(Function(f) f.LastWriteTime).Last()
+        Assert.Contains(documento, File.ReadAllText(ticket.FullName))
         ' The sale's line keeps what was returned, so it can't be returned twice.
         Assert.Equal(1D, CDec(Ejecutar("SELECT cantidad_devuelta FROM detalle_documento WHERE idtransaccion = @id", "@id", id)))
     End Sub
@@ -230,6 +229,62 @@ Public Class PantallasPuntoVentaTests
             Assert.Equal(CDec(linea("importe_total")), CDec(linea("cantidad")) * CDec(linea("precio_unitario")))
             Assert.True(CDec(linea("importe_impuesto")) > 0)
         End Using
+    End Sub
+
+    ''' <summary>The quick sale's ticket (VentaRapidaRetail.Imprimir_Ticket in the electronic demo store) carries the sale's own number, the one
+    ''' its XML and the database give, not the document kind's abbreviation.</summary>
+    <Fact>
+    Public Sub Ticket_de_venta_rapida_lleva_el_numero_del_documento()
+        Dim BE = Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59))
+        BE.Codigo_Documento = "068"
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            BE.Idtransaccion = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+            GetType(VentaRapidaRetail).GetField("BE", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(pantalla, BE)
+            pantalla.Imprimir_Ticket(CStr(BE.Idtransaccion), True)
+        End Using
+        Assert.Equal(BE.Documento, CStr(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion = @id", "@id", BE.Idtransaccion)))
+        Dim ticket = Directory.GetFiles(Path.Combine(ConfigurationManager.AppSettings("ruta_impresion_pos"), "impresora"), BE.Documento & "_*.txt").Single()
+        Assert.Contains(" " & BE.Documento, File.ReadAllText(ticket))
+    End Sub
+
+    ''' <summary>Paying with points (setting flag_pago_puntos S): the customer picked in the quick sale brings its card's balance, points are applied
+    ''' and the total the sale charges (S_Total, as Cobrar hands it to the payment dialog) is net of them. The card of the demo customer 15 first earns
+    ''' points on a sale (as Grabar_Documento_Venta saves it).</summary>
+    <Fact>
+    Public Sub Venta_rapida_paga_parte_con_los_puntos_del_cliente()
+        Dim ganada = Venta.Nueva(100, Today, "0001", Venta.Pago("001", "01", 100))
+        ganada.Idpersona = 15 : ganada.Puntos_ganados = 10
+        TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(ganada, Nothing, Nothing, Puntos:=New Puntos_Chic_BE With {.idtarjeta = 2, .porcentaje = "0.05"})
+        Dim saldo = CDec(New TelviZo.BusinessLogic.Puntos_BL().saldoPorTarjeta(2, "T").Rows(0)("puntos_disponibles"))
+        ConfigurationManager.AppSettings.Set("flag_pago_puntos", "S")
+        Try
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of MensajeSimple).ToList()
+                                           f.Close()
+                                       Next
+                                   End Sub
+                t.Start()
+                Using principal As New Principal
+                    principal.Show()
+                    Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+                    Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                    Ctl(pantalla, "btnCliente").Checked = True
+                    Ctl(pantalla, "busGeneral").Codigo = "15"
+                    Assert.Equal(saldo, CDec(Ctl(pantalla, "txtPuntosDisponibles").EditValue))
+                    Dim aplicados = CDec(Ctl(pantalla, "txtPuntosAplicados").EditValue)
+                    Assert.True(aplicados > 0)
+                    pantalla.Actualizar_Labels()
+                    Dim bruto = CDec(CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Compute("SUM(importe_total)", ""))
+                    Assert.Equal(bruto - aplicados, CDec(GetType(VentaRapidaRetail).GetField("S_Total", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pantalla)))
+                End Using
+            End Using
+        Finally
+            ConfigurationManager.AppSettings.Set("flag_pago_puntos", "N")
+        End Try
     End Sub
 
     ''' <summary>The sale's stock movement (VentaRapidaRetail.Grabar_Kardex) is the one the register's settings name, and it is an exit.</summary>
