@@ -13,28 +13,22 @@ Partial Class FacturarGuiasMasiva
         Me.gvPrincipal.OptionsSelection.MultiSelect = True
         Me.colOk = New DevExpress.XtraGrid.Columns.GridColumn() With {.Caption = "OK", .FieldName = "ok", .Visible = True, .VisibleIndex = 0}
         Me.colGuia = New DevExpress.XtraGrid.Columns.GridColumn() With {.Caption = "Guía", .FieldName = "documento", .Visible = True, .VisibleIndex = 1}
-        Me.colGuia.OptionsColumn.AllowEdit = False
         Me.colFecha = New DevExpress.XtraGrid.Columns.GridColumn() With {.Caption = "Fecha", .FieldName = "fecha", .Visible = True, .VisibleIndex = 2}
-        Me.colFecha.OptionsColumn.AllowEdit = False
         Me.colAlmacen = New DevExpress.XtraGrid.Columns.GridColumn() With {.Caption = "Almacén", .FieldName = "almacen", .Visible = True, .VisibleIndex = 3}
-        Me.colAlmacen.OptionsColumn.AllowEdit = False
         Me.colCliente = New DevExpress.XtraGrid.Columns.GridColumn() With {.Caption = "Cliente", .FieldName = "persona", .Visible = True, .VisibleIndex = 4}
-        Me.colCliente.OptionsColumn.AllowEdit = False
         Me.colCantidad.Caption = "Cantidad"
         Me.colCantidad.FieldName = "cantidad"
         Me.colCantidad.Visible = True
         Me.colCantidad.VisibleIndex = 5
-        Me.colCantidad.OptionsColumn.AllowEdit = False
         Me.colMoneda = New DevExpress.XtraGrid.Columns.GridColumn() With {.Caption = "Moneda", .FieldName = "codigo_moneda", .Visible = True, .VisibleIndex = 6}
-        Me.colMoneda.OptionsColumn.AllowEdit = False
         Me.colPedido = New DevExpress.XtraGrid.Columns.GridColumn() With {.Caption = "Pedido", .FieldName = "idpedido", .Visible = True, .VisibleIndex = 7}
-        Me.colPedido.OptionsColumn.AllowEdit = False
         Me.colComentario = New DevExpress.XtraGrid.Columns.GridColumn() With {.Caption = "Comentario", .FieldName = "comentario", .Visible = True, .VisibleIndex = 8}
-        Me.colComentario.OptionsColumn.AllowEdit = False
         Me.colEstadoGuia = New DevExpress.XtraGrid.Columns.GridColumn() With {.Caption = "Estado", .FieldName = "estado", .Visible = True, .VisibleIndex = 9}
-        Me.colEstadoGuia.OptionsColumn.AllowEdit = False
         Me.colIdKardex = New DevExpress.XtraGrid.Columns.GridColumn() With {.Caption = "Id", .FieldName = "idkardex", .Visible = True, .VisibleIndex = 10}
-        Me.colIdKardex.OptionsColumn.AllowEdit = False
+        ' Only the tick is typed.
+        For Each c In {Me.colGuia, Me.colFecha, Me.colAlmacen, Me.colCliente, Me.colCantidad, Me.colMoneda, Me.colPedido, Me.colComentario, Me.colEstadoGuia, Me.colIdKardex}
+            c.OptionsColumn.AllowEdit = False
+        Next
         Me.colOk.ColumnEdit = Me.chkOK
         ' The invoice's customer (the guide's order's), looked up as the customer filter above it is.
         Me.busCliente.CargarTodo = True
