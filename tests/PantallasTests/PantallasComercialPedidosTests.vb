@@ -143,6 +143,34 @@ Public Class PantallasComercialPedidosTests
     End Sub
 
     <Fact>
+    Public Sub RegDocVentasConMotivoVentaSacaLaMercaderiaConGuia()
+        Using pantalla As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "", .Flag_consignacion = "N"}
+            pantalla.Show()
+            Ctl(pantalla, "busDocumento").Codigo = "001"
+            Ctl(pantalla, "cboMotivo").EditValue = "01"
+            Assert.Equal("005", Ctl(pantalla, "rgDocumentoAlmacen").EditValue)
+            Assert.NotNull(Ctl(pantalla, "cboSeriesAlmacen").EditValue)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PedidosEditGuardaElTotalDeCadaLinea()
+        Using pantalla As New PedidosEdit
+            pantalla.Show()
+            Dim tb = New Pedidos_BL().traerDetallePorId(0).Clone()
+            tb.Rows.Add(tb.NewRow())
+            For Each c As DataColumn In tb.Columns
+                If c.DataType Is GetType(Decimal) Then tb.Rows(0)(c) = 0D Else If c.DataType Is GetType(String) Then tb.Rows(0)(c) = "N" Else If c.DataType Is GetType(Integer) Then tb.Rows(0)(c) = 0
+            Next
+            tb.Rows(0)("codigo_producto") = "1000100001" : tb.Rows(0)("cantidad") = 2D : tb.Rows(0)("importe") = 100D : tb.Rows(0)("importe_total") = 118D
+            pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+            pantalla.preparar()
+            Dim BE = DirectCast(pantalla.GetType().GetField("BE", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), Pedidos_BE)
+            Assert.Equal(118D, BE.Detalles(0).IMPORTE_TOTAL)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ManClienteEditNoPideCumpleanosAUnaEmpresa()
         Using pantalla As New Man_Cliente_Edit With {.Id_Registro = 15}
             pantalla.Show()

@@ -15,7 +15,7 @@ Public Class PantallasKTests
         Dim id = CInt(Now.Ticks Mod 100000000) + 800000000
         Ejecutar("INSERT INTO kardex (idkardex, idalmacen, codigo_documento, numero_serie, numero_documento, fecha, tipo_movimiento, idpersona, codigo_estado) " &
                  "VALUES (@k, 1, '005', 1, 78, @f, 'S', 1, '01')", "@k", id, "@f", Now)
-        Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, cantidad_facturada, precio_venta) VALUES (@k, 1, '1000100001', '01', 10, 4, 50)", "@k", id)
+        Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, cantidad_facturada, precio_venta) VALUES (@k, 1, '1000100001', '01', 10, 4, 40.06)", "@k", id)
         Dim idt As Object = Nothing
         Dim antes = CInt(Ejecutar("SELECT COALESCE(MAX(idtransaccion), 0) FROM cabecera_documento"))
         Try
@@ -40,6 +40,8 @@ Public Class PantallasKTests
             ' Ten sent, four invoiced before: the invoice takes the six left, and the guide has none left.
             Assert.Equal(6D, CDec(Ejecutar("SELECT cantidad FROM detalle_documento WHERE idtransaccion = @t AND codigo_producto = '1000100001'", "@t", idt)))
             Assert.Equal(10D, CDec(Ejecutar("SELECT cantidad_facturada FROM detalle_kardex WHERE idkardex = @k", "@k", id)))
+            ' Six at 40.06 are 240.36: the subtotal (203.69) and the IGV (36.67, not 36.66) add up to the total.
+            Assert.Equal(0D, CDec(Ejecutar("SELECT importe_subtotal + importe_impuesto - importe_total FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt)))
             ' The invoice takes its series' number, so the next invoice is offered the one after it.
             Assert.Equal(CInt(Ejecutar("SELECT numero_documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt)),
                          CInt(Ejecutar("SELECT s.numero_actual FROM documento_serie s JOIN cabecera_documento c ON c.codigo_documento = s.codigo_documento AND c.numero_serie = s.numero_serie WHERE c.idtransaccion = @t", "@t", idt)))
