@@ -86,6 +86,7 @@ Public Class PantallasEditoresTests
 
     <Fact>
     Public Sub LaListaDeGruposTieneElTecladoAlCerrarseElGrupoEditado()
+        Dim usuario = ConfigurationManager.AppSettings("usuario_id")
         ConfigurationManager.AppSettings.Set("usuario_id", "ADMIN")   ' who may edit groups
         General.TB_Acceso = Nothing
         General.TB_Estados = TelviZo.BusinessLogic.Estado_BL.Listar_Todos()   ' as the program's start loads them
@@ -107,7 +108,7 @@ Public Class PantallasEditoresTests
                 Assert.True(grupos.Focused)
             End Using
         Finally
-            ConfigurationManager.AppSettings.Set("usuario_id", "VENTAS")
+            ConfigurationManager.AppSettings.Set("usuario_id", usuario)
             General.TB_Acceso = Nothing
         End Try
     End Sub
