@@ -95,7 +95,7 @@ Public Class Compensacion_BL
             "CASE WHEN a.codigo_moneda = '02' THEN a.importe * a.tipo_cambio ELSE a.importe END AS importe_soles, " &
             "CASE WHEN a.codigo_moneda = '02' THEN a.importe ELSE a.importe / NULLIF(a.tipo_cambio, 0) END AS importe_dolares, " &
             "pr.proyecto, a.idvoucher, v.voucher, v.idauditoria AS idauditoria_vou, " &
-            "v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, " &
+            Voucher_BL.Comprobante & " AS comprobante, " &
             "a.flag_contabilizado, a.codigo_estado, COALESCE(e.estado, a.codigo_estado) AS estado, a.idauditoria FROM compensacion a " &
             "LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto LEFT JOIN voucher v ON v.idvoucher = a.idvoucher " &
             "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE a.fecha >= @fi AND a.fecha < @ff ORDER BY a.fecha, a.idcompensacion",

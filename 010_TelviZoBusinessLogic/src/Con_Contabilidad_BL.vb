@@ -26,7 +26,7 @@ Public Class Con_Contabilidad_BL
     Public Shared Function Listar_Analisis_Cuenta_Analitico_Documento_Movimiento(ByVal Anio As Object, ByVal Mes As Object, ByVal Codigo_Moneda As Object, ByVal Cuenta As Object,
                                                                                  ByVal Analitico As Object, ByVal Codigo_Documento As Object, ByVal Documento As Object) As DataTable
         Dim i = Importe(Codigo_Moneda)
-        Return Datos.Tabla("SELECT v.idvoucher, v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, " &
+        Return Datos.Tabla("SELECT v.idvoucher, " & Voucher_BL.Comprobante & " AS comprobante, " &
             "d.fecha AS FECHA, d.fecha_vencimiento AS FECHA_VENCIMIENTO, d.analitico AS ANALITICO, p.persona AS DESCRIPCION_ANALITICO, c.descripcion AS DESCRIPCION_CUENTA, " &
             "t.abreviado AS TD, d.documento, d.glosa AS concepto, d.tipo_cambio, CASE WHEN d.dh = 'D' THEN " & i & " ELSE 0 END AS debe, CASE WHEN d.dh = 'H' THEN " & i & " ELSE 0 END AS haber " &
             Base & "AND d.codigo_documento = @td AND d.documento = @doc ORDER BY d.fecha, v.idvoucher",

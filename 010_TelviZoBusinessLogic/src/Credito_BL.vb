@@ -133,7 +133,7 @@ Public Class Credito_BL
         Return Datos.Tabla("SELECT a.idcredito, a.numero_documento, a.fecha, a.idpersona, b.persona, b.numero_identidad, a.codigo_moneda, m.abreviado AS mon, a.importe, a.tipo_cambio, a.glosa, " &
             "CASE WHEN a.codigo_moneda = '02' THEN a.importe * a.tipo_cambio ELSE a.importe END AS importe_soles, " &
             "CASE WHEN a.codigo_moneda = '02' THEN a.importe ELSE COALESCE(a.importe / NULLIF(a.tipo_cambio, 0), 0) END AS importe_dolares, pr.proyecto, v.voucher, v.idauditoria AS idauditoria_vou, " &
-            "v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, " &
+            Voucher_BL.Comprobante & " AS comprobante, " &
             "a.idvoucher, a.codigo_estado, e.estado, a.idauditoria, (SELECT COUNT(*) FROM credito_documento c WHERE c.idcredito = a.idcredito) AS nro_letras FROM credito a " &
             "LEFT JOIN persona b ON b.idpersona = a.idpersona LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
             "LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto LEFT JOIN voucher v ON v.idvoucher = a.idvoucher WHERE 1 = 1" &

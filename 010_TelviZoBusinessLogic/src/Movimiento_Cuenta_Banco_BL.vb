@@ -91,7 +91,7 @@ Public Class Movimiento_Cuenta_Banco_BL
             "COALESCE((SELECT SUM(CASE WHEN x.ingreso_egreso = 'I' THEN x.importe ELSE -x.importe END) FROM movimiento_cuenta_banco x WHERE x.codigo_banco = @b AND x.cuenta_banco = @c AND (x.ingreso_egreso = @ie OR COALESCE(@ie, '') = '') AND x.fecha < @ini), 0) + " &
             "SUM(CASE WHEN a.ingreso_egreso = 'I' THEN a.importe ELSE -a.importe END) OVER (ORDER BY a.fecha, a.movimiento) AS campo_calculado, a.codigo_documento, a.documento, d.abreviado || ' ' || COALESCE(a.documento, '') AS doc, " &
             "cm.descripcion AS concepto, a.automatico, a.responsable, pr.proyecto, a.idvoucher, v.idauditoria AS idauditoria_vou, " &
-            "v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, " &
+            Voucher_BL.Comprobante & " AS comprobante, " &
             "a.flag_contabilizado, a.flag_conciliado, a.idpersona, p.persona, a.codigo_estado, a.idauditoria FROM movimiento_cuenta_banco a " &
             "LEFT JOIN voucher v ON v.idvoucher = a.idvoucher LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto " &
             "LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN concepto_movimiento_banco cm ON cm.codigo_concepto_movimiento = a.codigo_concepto_movimiento " &

@@ -78,7 +78,7 @@ Public Class Provision_BL
             "a.idpersona, a.tipo_persona, c.persona, c.numero_identidad, a.codigo_moneda, m.abreviado AS mon, a.tipo_cambio, COALESCE(a.glosa, '') AS glosa, a.total_soles, a.total_dolares, " &
             "CASE WHEN a.codigo_moneda = '02' THEN a.total_dolares ELSE a.total_soles END AS total, a.detraccion_soles, a.detraccion_dolares, a.fondo_garantia_soles, " &
             "a.fondo_garantia_dolares, pr.proyecto, a.idvoucher, v.idauditoria AS idauditoria_vou, v.voucher, " &
-            "v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, " &
+            Voucher_BL.Comprobante & " AS comprobante, " &
             "a.codigo_estado, CASE WHEN a.codigo_estado = '05' THEN 'ANULADO' ELSE 'ACTIVO' END AS estado, a.idauditoria, CAST(0 AS boolean) AS ok" & cols.ToString() &
             " FROM provision a LEFT JOIN documento b ON b.codigo_documento = a.codigo_documento LEFT JOIN persona c ON c.idpersona = a.idpersona " &
             "LEFT JOIN moneda m ON m.codigo_moneda = a.codigo_moneda LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto LEFT JOIN voucher v ON v.idvoucher = a.idvoucher " &

@@ -4,7 +4,7 @@ Public Class Rpt_Contabilidad_BL
     ''' <summary>The voucher's header and lines, one row per line, as table "Voucher".</summary>
     Public Shared Function Listar_Voucher(ByVal IdVoucher As Object) As DataSet
         Dim dt = Datos.Tabla("SELECT v.idvoucher, v.anio, v.mes, v.codigo_libro, l.descripcion AS libro, v.voucher, v.fecha, v.glosa, v.tipo_cambio, v.moneda, " &
-            "v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, d.secuencia, d.cuenta, " &
+            Voucher_BL.Comprobante & " AS comprobante, d.secuencia, d.cuenta, " &
             "c.descripcion AS cuenta_nombre, d.glosa AS glosa_detalle, d.codigo_documento, d.documento, d.centro_costo, d.analitico, p.persona, d.dh, " &
             "CASE WHEN d.dh = 'D' THEN d.importe_soles ELSE 0 END AS debe_soles, CASE WHEN d.dh = 'H' THEN d.importe_soles ELSE 0 END AS haber_soles, " &
             "CASE WHEN d.dh = 'D' THEN d.importe_dolares ELSE 0 END AS debe_dolares, CASE WHEN d.dh = 'H' THEN d.importe_dolares ELSE 0 END AS haber_dolares " &
@@ -19,7 +19,7 @@ Public Class Rpt_Contabilidad_BL
 
     ''' <summary>The voucher's totals per account and side, as table "Voucher_Resumen".</summary>
     Public Shared Function Listar_Voucher_Resumen(ByVal IdVoucher As Object) As DataSet
-        Dim dt = Datos.Tabla("SELECT v.idvoucher, v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, " &
+        Dim dt = Datos.Tabla("SELECT v.idvoucher, " & Voucher_BL.Comprobante & " AS comprobante, " &
             "d.cuenta, MAX(c.descripcion) AS cuenta_nombre, SUM(CASE WHEN d.dh = 'D' THEN d.importe_soles ELSE 0 END) AS debe_soles, " &
             "SUM(CASE WHEN d.dh = 'H' THEN d.importe_soles ELSE 0 END) AS haber_soles, SUM(CASE WHEN d.dh = 'D' THEN d.importe_dolares ELSE 0 END) AS debe_dolares, " &
             "SUM(CASE WHEN d.dh = 'H' THEN d.importe_dolares ELSE 0 END) AS haber_dolares FROM voucher v INNER JOIN voucher_detalle d ON d.idvoucher = v.idvoucher " &

@@ -66,7 +66,7 @@ Public Class Transferencia_Banco_BL
         Return Datos.Tabla("SELECT a.codigo_transferencia, a.fecha, a.tipo_cambio, a.glosa, a.importe, a.importe_destino, a.codigo_moneda, a.codigo_moneda_destino, " &
             "a.codigo_banco_origen || ' - ' || a.cuenta_banco_origen || ' ' || COALESCE(o.descripcion, '') AS origen, " &
             "a.codigo_banco_destino || ' - ' || a.cuenta_banco_destino || ' ' || COALESCE(d.descripcion, '') AS destino, e.movimiento, e.cheque, e.descripcion AS concepto, " &
-            "a.idvoucher, v.voucher, v.idauditoria AS idauditoria_vou, v.codigo_libro || '-' || RIGHT('0' || CAST(v.mes AS varchar(2)), 2) || '-' || RIGHT('000000' || CAST(v.voucher AS varchar(6)), 6) AS comprobante, " &
+            "a.idvoucher, v.voucher, v.idauditoria AS idauditoria_vou, " & Voucher_BL.Comprobante & " AS comprobante, " &
             "a.codigo_estado, a.idauditoria FROM transferencia_banco a LEFT JOIN cuenta_banco o ON o.codigo_banco = a.codigo_banco_origen AND o.cuenta_banco = a.cuenta_banco_origen " &
             "LEFT JOIN cuenta_banco d ON d.codigo_banco = a.codigo_banco_destino AND d.cuenta_banco = a.cuenta_banco_destino " &
             "LEFT JOIN movimiento_cuenta_banco e ON e.codigo_tranferencia = a.codigo_transferencia AND e.ingreso_egreso = 'E' LEFT JOIN voucher v ON v.idvoucher = a.idvoucher " &
