@@ -36,16 +36,21 @@ namespace DevExpress.XtraEditors
             base.OnFormClosed(e);
             var c = focusBefore;
             focusBefore = null;
-            if (c != null) GiveFocusBack(c, 20);
+            if (c != null) GiveFocusBack(c);
         }
 
-        /// <summary>Once the dialog's own message loop has ended (its owner is disabled until then); a loop still held
-        /// by a dialog it opened is not waited for.</summary>
-        void GiveFocusBack(Control c, int tries)
+        /// <summary>Once the dialog's own message loop has ended (its owner is disabled until then), which takes a varying
+        /// number of turns; while another dialog holds that loop the wait is on its idle moments, so it doesn't spin.</summary>
+        void GiveFocusBack(Control c)
         {
             if (c.IsDisposed || !c.IsHandleCreated) return;
-            if (Modal) { if (tries > 0) c.BeginInvoke((Action)(() => GiveFocusBack(c, tries - 1))); }
-            else if (c.CanFocus) c.Focus();
+            if (!Modal) { if (c.CanFocus) c.Focus(); return; }
+            bool held = false;
+            foreach (Form f in Application.OpenForms) held |= f != this && f.Modal && f.Visible;
+            if (!held) { c.BeginInvoke((Action)(() => GiveFocusBack(c))); return; }
+            EventHandler idle = null;
+            idle = (s, e) => { Application.Idle -= idle; GiveFocusBack(c); };
+            Application.Idle += idle;
         }
 
         static Control FocusedIn(Control c)
