@@ -31,26 +31,14 @@ namespace DevExpress.XtraEditors
             base.OnLoad(e);
         }
 
+        /// <summary>A dialog's FormClosed comes at the end of its own message loop, and the base enables again the forms
+        /// that its ShowDialog disabled: the control that had the keyboard can take it back then.</summary>
         protected override void OnFormClosed(FormClosedEventArgs e)
         {
             base.OnFormClosed(e);
             var c = focusBefore;
             focusBefore = null;
-            if (c != null) GiveFocusBack(c);
-        }
-
-        /// <summary>Once the dialog's own message loop has ended (its owner is disabled until then), which takes a varying
-        /// number of turns; while another dialog holds that loop the wait is on its idle moments, so it doesn't spin.</summary>
-        void GiveFocusBack(Control c)
-        {
-            if (c.IsDisposed || !c.IsHandleCreated) return;
-            if (!Modal) { if (c.CanFocus) c.Focus(); return; }
-            bool held = false;
-            foreach (Form f in Application.OpenForms) held |= f != this && f.Modal && f.Visible;
-            if (!held) { c.BeginInvoke((Action)(() => GiveFocusBack(c))); return; }
-            EventHandler idle = null;
-            idle = (s, e) => { Application.Idle -= idle; GiveFocusBack(c); };
-            Application.Idle += idle;
+            if (c != null && !c.IsDisposed && c.IsHandleCreated && c.CanFocus) c.Focus();
         }
 
         static Control FocusedIn(Control c)
