@@ -195,4 +195,5 @@ SELECT setval(pg_get_serial_sequence('mb_demo.localizacion', 'idlocalizacion'), 
 INSERT INTO mb_demo.ubicacion (codigo_ubicacion, ubicacion) VALUES (1, 'PISO 1'), (2, 'MEZZANINE');
 SELECT setval(pg_get_serial_sequence('mb_demo.ubicacion', 'codigo_ubicacion'), 2);
 INSERT INTO mb_demo.parametro_inventarios (audit_costo_valorcoeficiente) VALUES ('0.30');
-UPDATE mb_demo.almacen_movimiento SET flag_venta = 'S' WHERE idmovimiento = 2;
+-- Sale movements (flag_venta): the sale's exit and the return's entry, whose guides carry their sale document or credit note
+UPDATE mb_demo.almacen_movimiento SET flag_venta = 'S' WHERE idmovimiento IN (2, 9);

@@ -17,13 +17,15 @@ Public Class PantallasImportacionesTests
         Ejecutar("INSERT INTO compras_orden_detalle (idorden, secuencia, codigo_producto, descripcion_articulo, cantidad, cantidad_atendida, precio_unitario, importe_total, codigo_unimed, codigo_estado) " &
                  "VALUES (@id, 1, '1000100001', 'TELA', 10, 0, 10, 100, '01', '03')", "@id", orden)
         Dim glosa = "IMPORTACION " & Now.Ticks
-        ' ListaOrdenCabecera is a dialog: once its worker has listed the order, the order is chosen as a user does.
+        ' ListaOrdenCabecera is a dialog: once its worker has listed the order, the order is chosen as a user does (a timer looks, as an idle
+        ' moment may not come again after the list is bound).
+        Dim reloj As New Timer With {.Interval = 200}
         Dim elegir As EventHandler = Sub(s, e)
                                          Dim lista = Application.OpenForms.OfType(Of ListaOrdenCabecera)().FirstOrDefault()
                                          If lista Is Nothing OrElse Not lista.Visible Then Exit Sub
                                          Dim tb = TryCast(Ctl(lista, "gcOrden").DataSource, DataTable)
                                          If tb Is Nothing OrElse tb.Select("idorden = " & orden).Length = 0 Then Exit Sub
-                                         RemoveHandler Application.Idle, elegir
+                                         reloj.Stop()
                                          Ctl(lista, "gvOrden").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idorden = " & orden)(0))
                                          Ctl(lista, "btnAceptar").PerformClick()
                                      End Sub
@@ -31,7 +33,8 @@ Public Class PantallasImportacionesTests
             Using pantalla As New ImportacionesEdit
                 pantalla.Show()
                 Ctl(pantalla, "txtGlosa").EditValue = glosa
-                AddHandler Application.Idle, elegir
+                AddHandler reloj.Tick, elegir
+                reloj.Start()
                 Ctl(pantalla, "btnAgregarOrden").PerformClick()
                 ' Clicking the order's row gives its number to the invoice fields (ClickOrden reads it as a number).
                 GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(pantalla, "gcOrden"), {EventArgs.Empty})
@@ -52,7 +55,7 @@ Public Class PantallasImportacionesTests
                 Assert.Equal(orden, CInt(DirectCast(Ctl(pantalla, "gcOrden").DataSource, DataTable).Rows(0)("idorden")))
             End Using
         Finally
-            RemoveHandler Application.Idle, elegir
+            reloj.Dispose()
             For Each t In {"importaciones_compras", "importaciones_detalle", "importaciones_gastos", "importaciones"}
                 Ejecutar("DELETE FROM " & t & " WHERE idimportacion IN (SELECT idimportacion FROM importaciones WHERE glosa = @g)", "@g", glosa)
             Next

@@ -49,19 +49,19 @@ Public Class ArchivoYVentasBITests
         Assert.Equal("COMPRA NACIONAL", fila("movimiento_almacen"))
     End Sub
 
-    ''' <summary>A sale's movement gives its sale document; a transformation's, whose idtransaccion is the transformation's id, none.</summary>
+    ''' <summary>A sale's movement and a return's (DEV-VTA) give their document; a transformation's, whose idtransaccion is the transformation's id, none.</summary>
     <Fact>
     Public Sub DataMart_de_movimientos_da_el_documento_de_venta_solo_a_la_venta()
         Dim p = "V" & (Now.Ticks Mod 100000000)
         Dim id = CInt(Valor("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, codigo_estado) " &
                             "VALUES (1, 1, '03', 1, 8, 'B001-8', @f, '12') RETURNING idtransaccion", "@f", Now))
         Try
-            For Each m In {2, 10}
+            For Each m In {2, 9, 10}
                 Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = m, .Codigo_Documento = "005", .Fecha = Now.AddMinutes(-1), .Codigo_Moneda = "01", .Idtransaccion = id,
                     .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = 1}})}, Nothing, Nothing, Nothing, Nothing)
             Next
             Dim filas = VentasBI_BL.DMMovimiento(Today, Today, " AND a.codigo_producto = '" & p & "'").Rows.Cast(Of DataRow)
-            Assert.Equal({"VENTA:B001-8", "TRANSFORMACION (SALIDA):"}, filas.Select(Function(r) r("movimiento_almacen") & ":" & If(IsDBNull(r("doc_vta")), "", r("doc_vta"))))
+            Assert.Equal({"VENTA:B001-8", "INGRESO POR DEVOLUCION DE VENTA:B001-8", "TRANSFORMACION (SALIDA):"}, filas.Select(Function(r) r("movimiento_almacen") & ":" & If(IsDBNull(r("doc_vta")), "", r("doc_vta"))))
         Finally
             Valor("DELETE FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)
         End Try

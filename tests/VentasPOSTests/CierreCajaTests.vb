@@ -9,7 +9,8 @@ Public Class CierreCajaTests
     <Fact>
     Public Sub Cierre_guarda_los_totales_del_dia_una_vez()
         Dim caja = "T" & New Random().Next(100000, 999999).ToString()
-        Dim dia = Today.AddDays(-1)
+        ' A day of its own, long ago: the closing's check (Valida_Movimientos) reads every sale of branch 1 on the day, not only this register's.
+        Dim dia = New Date(1960, 1, 1).AddDays(New Random().Next(0, 10000))
         Assert.True(DocumentoVenta_BL.NuevoComercial(Venta.Nueva(200, dia, caja, Venta.Pago("001", "01", 100), Venta.Pago("001", "02", 20), Venta.Pago("002", "01", 25)), Nothing, Nothing) > 0)
         Assert.True(Cambio_Dinero_Caja_BL.Nuevo(New Cambio_Dinero_Caja_BE With {.Codigo_Banco = "01", .Cuenta_Banco = caja, .Fecha = dia, .Moneda_Origen = "01",
                                                                                 .Moneda_Cambio = "02", .Tipo_Cambio = 3.75D, .Importe_Origen = 75, .Importe_Cambio = 20}))
