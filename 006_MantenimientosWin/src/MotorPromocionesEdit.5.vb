@@ -118,24 +118,24 @@ Partial Public Class MotorPromocionesEdit
 
         ' These rows use BE.IDMOTOR, so the reflection pass above must run first; it can set
         ' IDMOTOR from a control tagged with that name.
-        For Each VRow2 In (From row In TBTemporadas Where TypeOf row Is DataRow)
+        For Each VRow2 In (From row In TBTemporadas Where row("ACTIVO") = True)
             TBParametrosCaracteristicas.Rows.Add(BE.IDMOTOR, 1, VRow2("IDITEM"))
         Next
 
 
-        For Each VRow4 In (From row In TBTipoProducto Where TypeOf row Is DataRow)
+        For Each VRow4 In (From row In TBTipoProducto Where row("ACTIVO") = True)
             TBParametrosCaracteristicas.Rows.Add(BE.IDMOTOR, 1, VRow4("IDITEM"))
         Next
 
-        For Each VRow6 In (From row In TBListaSucursales Where TypeOf row Is DataRow)
+        For Each VRow6 In (From row In TBListaSucursales Where row("ACTIVO") = True)
             TBSucursales.Rows.Add(BE.IDMOTOR, VRow6("IDEMPRESA"), VRow6("IDSUCURSAL"))
         Next
 
-        ' Every category is paired with every line. For example, 2 categories and 3 lines give 6
+        ' Every ticked category is paired with every ticked line. For example, 2 categories and 3 lines give 6
         ' rows numbered 1 to 6. Each line's DESCUENTO is repeated for every category.
         Dim CAT As Integer = 0
-        For Each VRow8 In (From row In TBCategorias Where TypeOf row Is DataRow)
-            For Each VRow9 In (From row In TBLineas Where TypeOf row Is DataRow)
+        For Each VRow8 In (From row In TBCategorias Where row("ACTIVO") = True)
+            For Each VRow9 In (From row In TBLineas Where row("ACTIVO") = True)
                 CAT = CAT + 1
                 TBCategoriasLineas.Rows.Add(BE.IDMOTOR, CAT, VRow8("IDCATEGORIA"), VRow9("IDLINEA"), VRow9("DESCUENTO"))
             Next
@@ -143,18 +143,18 @@ Partial Public Class MotorPromocionesEdit
 
         ' Same pairing as above, with PRECIO_OFERTA carried from each line.
         Dim CAT2 As Integer = 0
-        For Each VRow10 In (From row In TBCategorias2 Where TypeOf row Is DataRow)
-            For Each VRow11 In (From row In TBLineas2 Where TypeOf row Is DataRow)
+        For Each VRow10 In (From row In TBCategorias2 Where row("ACTIVO") = True)
+            For Each VRow11 In (From row In TBLineas2 Where row("ACTIVO") = True)
                 CAT2 = CAT2 + 1
                 TBCategoriasLineas2.Rows.Add(BE.IDMOTOR, CAT2, VRow10("IDCATEGORIA"), VRow11("IDLINEA"), VRow11("DESCUENTO"), VRow11("PRECIO_OFERTA"))
             Next
         Next
 
-        For Each VRow12 In (From row In TBListaMarcas Where TypeOf row Is DataRow)
+        For Each VRow12 In (From row In TBListaMarcas Where row("ACTIVO") = True)
             TBMarcas.Rows.Add(BE.IDMOTOR, VRow12("CODIGO_MARCA"))
         Next
 
-        For Each VRow13 In (From row In TBListaFormaPago Where TypeOf row Is DataRow)
+        For Each VRow13 In (From row In TBListaFormaPago Where row("ACTIVO") = True)
             TBFormaPago.Rows.Add(BE.IDMOTOR, VRow13("codigo_forma_pagoventa"), VRow13("forma_pagoventa"))
         Next
 

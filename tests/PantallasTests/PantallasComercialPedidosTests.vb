@@ -124,6 +124,35 @@ Public Class PantallasComercialPedidosTests
     End Sub
 
     <Fact>
+    Public Sub MotorPromocionesEditGrabaSoloLaSucursalYLaFormaDePagoMarcadas()
+        Dim descripcion = "PROMO MARCADAS " & Now.Ticks
+        Try
+            Using pantalla As New MotorPromocionesEdit
+                pantalla.Show()
+                Ctl(pantalla, "txtDescripcion").EditValue = descripcion
+                Ctl(pantalla, "deFechaInicio").EditValue = Today
+                Ctl(pantalla, "deFechaFin").EditValue = Today.AddDays(1)
+                Ctl(pantalla, "cbTipoPromocion").EditValue = 1
+                Dim campo = Function(n As String) DirectCast(pantalla.GetType().GetField(n, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable)
+                campo("TBListaSucursales").Select("IDSUCURSAL = 2")(0)("ACTIVO") = True
+                campo("TBListaFormaPago").Select("codigo_forma_pagoventa = '002'")(0)("ACTIVO") = True
+                pantalla.GetType().GetMethod("Guardar", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pantalla, Nothing)
+            End Using
+            Dim id = Ejecutar("SELECT idmotor FROM motor_promocion WHERE descripcion = @d", "@d", descripcion)
+            Assert.NotNull(id)
+            ' Only the rows ticked are stored: one branch, one payment form and no season or purchase type.
+            Assert.Equal("2", CStr(Ejecutar("SELECT string_agg(CAST(idsucursal AS varchar), ',') FROM motor_promocion_sucursal WHERE idmotor = @m", "@m", id)))
+            Assert.Equal("002", CStr(Ejecutar("SELECT string_agg(codigo_forma_pagoventa, ',') FROM motor_promocion_forma_pago WHERE idmotor = @m", "@m", id)))
+            Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM motor_promocion_parametro_caracteristica WHERE idmotor = @m", "@m", id)))
+        Finally
+            For Each t In {"sucursal", "forma_pago", "parametro_caracteristica", "parametro", "categoria_linea", "categoria_linea2", "marca"}
+                Ejecutar("DELETE FROM motor_promocion_" & t & " WHERE idmotor IN (SELECT idmotor FROM motor_promocion WHERE descripcion = @d)", "@d", descripcion)
+            Next
+            Ejecutar("DELETE FROM motor_promocion WHERE descripcion = @d", "@d", descripcion)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ParametrosPuntosMarcaSoloLasSucursalesEnlazadas()
         Dim BL As New ParametrosPuntos_BL
         Dim BE = BL.traerPorID(1)
