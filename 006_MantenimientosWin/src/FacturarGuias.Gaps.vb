@@ -328,11 +328,7 @@ Partial Public Class FacturarGuias
 
             If rpta > 0 Then
                 ' The guides' lines invoiced now leave their remaining quantity.
-                Dim guias As New Kardex_BE With {.Detalles = New List(Of Kardex_BE.DetalleBE)}
-                For Each d In BE.Detalles
-                    guias.Detalles.Add(New Kardex_BE.DetalleBE With {.Idkardex = d.idkardex, .Codigo_Producto = d.Codigo_Producto, .Cantidad = d.Cantidad})
-                Next
-                Kardex_BL.movimientoKardex(guias, 0, rpta)
+                Kardex_BL.facturarGuias(BE, rpta)
                 AlertControl1.Show(Me, "Nuevo Doc. Venta", "Se grabo el Doc. Venta", "Ok", My.Resources.ok)
                 txtNumero_documento.EditValue = ""
                 actualizar()

@@ -200,7 +200,7 @@ Partial Public Class FacturarGuiasMasiva
                 base_percepcion = TBPercepciones.Rows(0)("base_percepcion")
             End If
 
-            If busCliente.Tabla.Rows(0)("idlista") <> Nothing Then
+            If Not IsDBNull(busCliente.Tabla.Rows(0)("idlista")) Then
             End If
         End If
     End Sub

@@ -84,7 +84,8 @@ Partial Public Class FacturarGuiasMasiva
                         Me.BE.idcanal = Me.busCliente.Tabla.Rows(0)("idcanal")
                         IdNuevo = Documento_Transaccion_BL.Nuevo(BE)
                         If IdNuevo > 0 Then
-
+                            ' The guides' lines invoiced now leave their remaining quantity.
+                            Kardex_BL.facturarGuias(BE, IdNuevo)
                             AlertControl1.Show(Me, "Nuevo Doc. Venta", "Se grabo el Doc. Venta", "Ok", My.Resources.ok)
                             ' The new id is recorded in lstDocumento and then reset to 0. This
                             ' lets the next save in the same bulk run create another document

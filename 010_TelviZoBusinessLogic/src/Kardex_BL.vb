@@ -451,6 +451,15 @@ Public Class Kardex_BL
         End Using
     End Sub
 
+    ''' <summary>Invoices with the sale IdTransaccion the guides' lines that its lines name (idkardex).</summary>
+    Public Shared Sub facturarGuias(ByVal Venta As Documento_Transaccion_BE, ByVal IdTransaccion As Object)
+        Dim guias As New Kardex_BE With {.Detalles = New List(Of Kardex_BE.DetalleBE)}
+        For Each d In Venta.Detalles
+            guias.Detalles.Add(New Kardex_BE.DetalleBE With {.Idkardex = d.idkardex, .Codigo_Producto = d.Codigo_Producto, .Cantidad = d.Cantidad})
+        Next
+        movimientoKardex(guias, 0, IdTransaccion)
+    End Sub
+
     Public Shared Function Listar_Rotulo(ByVal IdKardex As Object, ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT a.idkardex, a.nombre, a.direccion_entrega, CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, " &
                            "al.almacen, (SELECT SUM(d.cantidad) FROM detalle_kardex d WHERE d.idkardex = a.idkardex) AS cantidad FROM kardex a LEFT JOIN almacen al ON al.idalmacen = a.idalmacen " &

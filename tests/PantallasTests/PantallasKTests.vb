@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Mantenimientos.Win
 Imports TelviZo.BusinessLogic
 
-''' <summary>Invoicing dispatch guides (FacturarGuias), approved web orders (FacturarPedidos) and the company filter of FacturarPedidosLinio (part K).</summary>
+''' <summary>Invoicing dispatch guides (FacturarGuias, FacturarGuiasMasiva), approved web orders (FacturarPedidos) and the company filter of FacturarPedidosLinio (part K).</summary>
 Public Class PantallasKTests
 
     Public Sub New()
@@ -53,6 +53,58 @@ Public Class PantallasKTests
             End If
             Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", id)
             Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FacturarGuiasMasivaFacturaLasGuiasDelClienteUnaVez()
+        ' An order of ten served on two guides of five; Generar Documentos invoices both guides chosen together.
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 1, .IDALMACEN = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .IMPORTE_TOTAL = 590,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 10, .PRECIO_UNITARIO = 59, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 590}})}
+        Dim BL As New Pedidos_BL
+        BL.nuevo(BE)
+        Dim guias = {CInt(Now.Ticks Mod 100000000) + 810000000, 0}
+        guias(1) = guias(0) + 1
+        Dim antes = CInt(Ejecutar("SELECT COALESCE(MAX(idtransaccion), 0) FROM cabecera_documento"))
+        Try
+            For Each k In guias
+                Ejecutar("INSERT INTO kardex (idkardex, idalmacen, codigo_documento, numero_serie, numero_documento, fecha, tipo_movimiento, idpersona, codigo_estado) " &
+                         "VALUES (@k, 1, '005', 1, 79, CURRENT_DATE, 'S', 1, '01')", "@k", k)
+                Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, cantidad_facturada, idpedido) VALUES (@k, 1, '1000100001', '01', 5, 0, @p)", "@k", k, "@p", BE.IDPEDIDO)
+            Next
+            Using pantalla As New FacturarGuiasMasiva
+                pantalla.Show()
+                Ctl(pantalla, "busCliente2").Codigo = "1"
+                Dim vista = Ctl(pantalla, "gvPrincipal")
+                Dim hasta = Now.AddSeconds(20)
+                While vista.RowCount < 2 AndAlso Now < hasta
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+                vista.ClearSelection()
+                For h = 0 To vista.RowCount - 1
+                    If guias.Contains(CInt(vista.GetRowCellValue(h, "idkardex"))) Then vista.SelectRow(h)
+                Next
+                Ctl(pantalla, "busCliente").Codigo = "1"
+                Ctl(pantalla, "busDocumento").Codigo = "001"
+                Ctl(pantalla, "deFechaVencimiento").EditValue = Now
+                Confirmando(Sub() pantalla.GetType().GetMethod("blbFacturarLetras_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pantalla, {Nothing, Nothing}))
+            End Using
+            Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001'", "@a", antes)))
+            ' Each guide is invoiced once, in full, and the screen does not offer it again.
+            For Each k In guias
+                Assert.Equal(5D, CDec(Ejecutar("SELECT cantidad_facturada FROM detalle_kardex WHERE idkardex = @k", "@k", k)))
+            Next
+            Assert.Equal(0, Kardex_BL.salidasPorFacturarMayorista(0, "a.idkardex IN (" & guias(0) & ", " & guias(1) & ")").Rows.Count)
+        Finally
+            Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion IN (SELECT idtransaccion FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001')", "@a", antes)
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001'", "@a", antes)
+            For Each k In guias
+                Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", k)
+                Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", k)
+            Next
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
         End Try
     End Sub
 
