@@ -31,21 +31,14 @@ namespace DevExpress.XtraEditors
             base.OnLoad(e);
         }
 
+        /// <summary>A dialog's FormClosed comes at the end of its own message loop, and the base enables again the forms
+        /// that its ShowDialog disabled: the control that had the keyboard can take it back then.</summary>
         protected override void OnFormClosed(FormClosedEventArgs e)
         {
             base.OnFormClosed(e);
             var c = focusBefore;
             focusBefore = null;
-            if (c != null) GiveFocusBack(c, 20);
-        }
-
-        /// <summary>Once the dialog's own message loop has ended (its owner is disabled until then); a loop still held
-        /// by a dialog it opened is not waited for.</summary>
-        void GiveFocusBack(Control c, int tries)
-        {
-            if (c.IsDisposed || !c.IsHandleCreated) return;
-            if (Modal) { if (tries > 0) c.BeginInvoke((Action)(() => GiveFocusBack(c, tries - 1))); }
-            else if (c.CanFocus) c.Focus();
+            if (c != null && !c.IsDisposed && c.IsHandleCreated && c.CanFocus) c.Focus();
         }
 
         static Control FocusedIn(Control c)
