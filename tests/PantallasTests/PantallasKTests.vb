@@ -99,9 +99,8 @@ Public Class PantallasKTests
         Finally
             Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion IN (SELECT idtransaccion FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001')", "@a", antes)
             Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001'", "@a", antes)
-            For Each k In guias
-                Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", k)
-                Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", k)
+            For Each t In {"detalle_kardex", "kardex"}
+                Ejecutar("DELETE FROM " & t & " WHERE idkardex IN (@k, @l)", "@k", guias(0), "@l", guias(1))
             Next
             Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
             Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
