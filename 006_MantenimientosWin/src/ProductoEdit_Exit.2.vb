@@ -153,14 +153,19 @@ Partial Public Class ProductoEdit_Exit
         TBColores = BLCaracteristicas.traerItemsPorCaracteristica(CInt(Val(cboCaracteristicasColorTelas.Codigo)))
         TBColores.Columns.Add("print", GetType(Boolean))
         TBColores.Columns.Add("prov", GetType(System.String))
+        ' hijo: a colour the fabric picked in Producto already has as a child; it shows ticked and makes no new code.
+        TBColores.Columns.Add("hijo", GetType(Boolean))
 
         ' Accepting before and after filling the new columns leaves every row Unchanged, with
         ' print False and prov empty instead of DBNull.
         TBColores.AcceptChanges()
+        Dim hijos As DataTable = Producto_BL.traerItemsDeHijos(cboProducto.Codigo)
 
         For Each row As DataRow In TBColores.Rows()
             row("prov") = ""
             row("print") = False
+            row("hijo") = hijos.Select("iditem = " & row("iditem")).Length > 0
+            row("ok") = row("hijo")
 
         Next
         TBColores.AcceptChanges()

@@ -97,9 +97,9 @@ Partial Public Class ProductoEdit_Exit
 
     Sub generaHijos()
         ' The table is rebuilt from scratch, so a colour that was unticked drops out. Each colour
-        ' with ok=True gives exactly one child row.
+        ' with ok=True gives exactly one child row, unless it is a child already (hijo).
         Me.TBCodigos.Clear()
-        For Each r_color As DataRow In Me.TBColores.Select("ok=True")
+        For Each r_color As DataRow In Me.TBColores.Select("ok=True AND hijo=False")
             Dim registro As DataRow = Me.TBCodigos.NewRow
             registro.Item("generico") = Me.txtGenerico.EditValue
             ' The child code is the generic code plus the colour abbreviation, so 03120007 with AZ
@@ -153,6 +153,9 @@ Partial Public Class ProductoEdit_Exit
                     ' If the product has several season rows, the last one wins.
                     cboTemporada.Codigo = r_fila.Item("iditem")
                 Next
+                ' its colours: the list of the characteristic its children carry, with theirs ticked (cargarColores)
+                Dim hijos As DataTable = Producto_BL.traerItemsDeHijos(cboProducto.Codigo)
+                If hijos.Rows.Count > 0 Then cboCaracteristicasColorTelas.Codigo = hijos.Rows(0)("idcaracteristica") Else cargarColores()
 
                 'Mostrar la secuencia desde el producto
                 Secuencia_Producto = CInt(c_producto.Codigo_Producto.Substring(c_producto.Codigo_Producto.Length - 4, 4))

@@ -175,11 +175,16 @@ Partial Public Class ProductoEdit_talraDor
         ' These columns exist only on the form; every row starts with print False and prov empty.
         TBColores.Columns.Add("print", GetType(Boolean))
         TBColores.Columns.Add("prov", GetType(String))
+        ' hijo: a colour the fabric picked in Producto already has as a child; it shows ticked and makes no new code.
+        TBColores.Columns.Add("hijo", GetType(Boolean))
         TBColores.AcceptChanges()
+        Dim hijos As DataTable = Producto_BL.traerItemsDeHijos(cboProducto.Codigo)
         Dim FR As DataRow
         For Each FR In TBColores.Rows
             FR("prov") = ""
             FR("print") = False
+            FR("hijo") = hijos.Select("iditem = " & FR("iditem")).Length > 0
+            FR("ok") = FR("hijo")
         Next
         ' Accepting after the defaults are set keeps them from showing as pending row edits.
         TBColores.AcceptChanges()

@@ -279,12 +279,12 @@ Partial Public Class ProductoEdit_talraDor
     End Sub
 
     Public Sub generaHijos()
-        ' Rows are rebuilt from scratch from the ticked colours only (ok=True). Earlier rows never
-        ' survive a regeneration.
+        ' Rows are rebuilt from scratch from the ticked colours only (ok=True) that are not children
+        ' yet (hijo). Earlier rows never survive a regeneration.
         TBCodigos.Clear()
         Dim item As System.Data.DataRow
 
-        Dim color() As DataRow = TBColores.Select("ok=True")
+        Dim color() As DataRow = TBColores.Select("ok=True AND hijo=False")
         For Each Dr As DataRow In color
             item = TBCodigos.NewRow
             item("generico") = txtGenerico.EditValue

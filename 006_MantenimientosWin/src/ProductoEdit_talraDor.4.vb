@@ -39,6 +39,9 @@ Partial Public Class ProductoEdit_talraDor
                 For Each dr As DataRow In items.Select("identificador='TEMPORADAS'")
                     cboTemporada.Codigo = dr.Item("iditem")
                 Next
+                ' its colours: the list of the characteristic its children carry, with theirs ticked (cargarColores)
+                Dim hijos As DataTable = Producto_BL.traerItemsDeHijos(cboProducto.Codigo)
+                If hijos.Rows.Count > 0 Then cboCaracteristicasColorTelas.Codigo = hijos.Rows(0)("idcaracteristica") Else cargarColores()
 
 
 

@@ -203,12 +203,17 @@ Partial Public Class ProductoTelasEdit
 
         TBColores.Columns.Add("print", GetType(Boolean))
         TBColores.Columns.Add("prov", GetType(String))
+        ' hijo: a colour the fabric picked in Producto already has as a child; it shows ticked and makes no new code.
+        TBColores.Columns.Add("hijo", GetType(Boolean))
         TBColores.AcceptChanges()
+        Dim hijos As DataTable = Producto_BL.traerItemsDeHijos(cboProducto.Codigo)
 
-        ' Fill the added columns so the grid shows unticked rows and empty text instead of DBNull.
+        ' Fill the added columns so the grid shows empty text instead of DBNull.
         For Each tabla As DataRow In TBColores.Rows
             tabla("prov") = ""
             tabla("print") = False
+            tabla("hijo") = hijos.Select("iditem = " & tabla("iditem")).Length > 0
+            tabla("ok") = tabla("hijo")
 
         Next
         ' Commit the defaults so they are not pending changes on the table.

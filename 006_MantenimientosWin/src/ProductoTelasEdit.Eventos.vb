@@ -17,11 +17,11 @@ Partial Public Class ProductoTelasEdit
         generaHijos()
     End Sub
 
-    ''' <summary>One child per ticked colour: generic + supplier + season + colour abbreviations.</summary>
+    ''' <summary>One child per ticked colour that is not one yet: generic + supplier + season + colour abbreviations.</summary>
     Sub generaHijos()
         If TBCodigos.Columns.Count = 0 OrElse Not TBColores.Columns.Contains("ok") Then Exit Sub
         TBCodigos.Clear()
-        For Each c As DataRow In TBColores.Select("ok=True")
+        For Each c As DataRow In TBColores.Select("ok=True AND hijo=False")
             Dim item As DataRow = TBCodigos.NewRow
             item("generico") = txtGenerico.EditValue
             item("codigo") = txtGenerico.EditValue & txtAbreviadoProveedor.EditValue & txtAbreviadoTemporada.EditValue & c("abreviado")
@@ -119,6 +119,9 @@ Partial Public Class ProductoTelasEdit
             txtDensidad.EditValue = ficha.Densidad
             rbTipoTela.EditValue = ficha.Tubular_abierta
         End If
+        ' its colours: the list of the characteristic its children carry, with theirs ticked (cargarColores)
+        Dim hijos As DataTable = Producto_BL.traerItemsDeHijos(p.Codigo_Producto)
+        If hijos.Rows.Count > 0 Then cboCaracteristicasColorTelas.Codigo = hijos.Rows(0)("idcaracteristica") Else cargarColores()
         generaHijos()
     End Sub
 

@@ -231,6 +231,12 @@ Public Class Producto_BL
                            "WHERE x.codigo_producto = @c ORDER BY x.idcaracteristica", "@c", CStr(If(Codigo_Producto, "")))
     End Function
 
+    ''' <summary>The characteristic items (idcaracteristica, iditem) its children carry: a fabric's colours (none for no code).</summary>
+    Public Shared Function traerItemsDeHijos(ByVal Codigo_Producto As Object) As DataTable
+        Return Datos.Tabla("SELECT x.idcaracteristica, x.iditem FROM producto p JOIN producto_caracteristica x ON x.codigo_producto = p.codigo_producto " &
+                           "WHERE @c <> '' AND p.codigo_padre = @c AND p.codigo_producto <> @c", "@c", CStr(If(Codigo_Producto, "")))
+    End Function
+
     Public Shared Function traerReceta(ByVal Codigo_Producto As Object) As DataTable
         Return Datos.Tabla("SELECT r.codigo_producto AS idproducto, r.codigo_insumo AS codigo_producto, p.producto, r.cantidad, r.codigo_unimed FROM producto_receta r " &
                            "LEFT JOIN producto p ON p.codigo_producto = r.codigo_insumo WHERE r.codigo_producto = @c", "@c", CStr(If(Codigo_Producto, "")))
