@@ -112,6 +112,11 @@ Partial Public Class ProductoTelasEdit
         cbTipoProducto.EditValue = p.Tipo_Producto
         txtProducto.EditValue = p.Producto
         txtGenerico.EditValue = p.Codigo_Producto
+        ' its supplier and season, whose abbreviations go into the codes of its new colours
+        cboProveedor.Codigo = p.Idpersona
+        For Each t As DataRow In Producto_BL.traerCaracteristiasPorProducto(p.Codigo_Producto).Select("identificador='TEMPORADAS'")
+            cboTemporada.Codigo = t("iditem")
+        Next
         Dim ficha As Producto_BE.FichaTecnicaBE = Producto_BL.traerFichaTecnicaTelas(p.Codigo_Producto)
         If ficha IsNot Nothing Then
             txtAncho.EditValue = ficha.Ancho

@@ -66,20 +66,21 @@ Public Class PantallasOtrasTests
     Public Sub ProductoTelasEditReabreLaTelaConSusColores()
         Dim cod = "TR" & (DateTime.Now.Ticks Mod 100000).ToString()
         Dim tela As New Producto_BE With {.Codigo_Producto = cod, .Producto = "TELA REABIERTA", .Codigo_UniMed = "01", .Idcategoria = 3, .Idlinea = 1, .Idsublinea = 1, .Codigo_Padre = "S",
-            .Flag_Padre = "S", .Hijos = New List(Of Producto_BE.HijosBE)({New Producto_BE.HijosBE With {.Codigo_hijo = cod & "BL", .Descripcion = "TELA REABIERTA BLANCO", .Iditem_color = 280202}})}
+            .Flag_Padre = "S", .Caracteristicas = New List(Of Producto_BE.CaracteristicasBE)({New Producto_BE.CaracteristicasBE With {.Iditem = "8"}}),
+            .Hijos = New List(Of Producto_BE.HijosBE)({New Producto_BE.HijosBE With {.Codigo_hijo = cod & "VBL", .Descripcion = "TELA REABIERTA BLANCO", .Iditem_color = 280202}})}
         Try
             Assert.True(TelviZo.BusinessLogic.Producto_BL.nuevaTela(tela))
             Using pantalla As New ProductoTelasEdit
                 pantalla.Show()
-                Ctl(pantalla, "cboTemporada").Codigo = "8"
                 Ctl(pantalla, "cboProducto").Codigo = cod
                 Dim colores As DataTable = Ctl(pantalla, "GridControl1").DataSource
                 Assert.Equal("BLANCO", String.Join(",", colores.Select("ok = True").Select(Function(r) r("item"))))
                 Ctl(pantalla, "GridView1").SetRowCellValue(Array.IndexOf(colores.Select().Select(Function(r) r("item").ToString).ToArray, "NEGRO"), "ok", True)
                 Ctl(pantalla, "btnGrabar").PerformClick()
             End Using
-            Assert.Equal("280202,280203", Ejecutar("SELECT string_agg(CAST(x.iditem AS varchar), ',' ORDER BY x.iditem) FROM producto p JOIN producto_caracteristica x ON x.codigo_producto = p.codigo_producto " &
-                                                   "WHERE p.codigo_padre = @c AND p.codigo_producto <> @c", "@c", cod))
+            ' the new colour's code carries the fabric's season (V) as its first colour's does
+            Assert.Equal(cod & "VBL:280202," & cod & "VNG:280203", Ejecutar("SELECT string_agg(p.codigo_producto || ':' || x.iditem, ',' ORDER BY x.iditem) FROM producto p " &
+                         "JOIN producto_caracteristica x ON x.codigo_producto = p.codigo_producto WHERE p.codigo_padre = @c AND p.codigo_producto <> @c", "@c", cod))
         Finally
             Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto IN (SELECT codigo_producto FROM producto WHERE codigo_padre = @c OR codigo_producto = @c)", "@c", cod)
             Ejecutar("DELETE FROM producto WHERE codigo_padre = @c OR codigo_producto = @c", "@c", cod)
