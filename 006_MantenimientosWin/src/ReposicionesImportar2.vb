@@ -383,6 +383,8 @@ Public Class ReposicionesImportar2
         DataTableNueva.Columns.Add("sku", GetType(String))
         DataTableNueva.Columns.Add("cantidad", GetType(Integer))
         GridControl1.DataSource = DataTableNueva
+        ' The designer's columns (a transfer list's) give way to the template's.
+        GridView1.PopulateColumns()
         If Not System.IO.Directory.Exists("C:\Torberio-ERP\TRF") Then
             ' The export fails if the folder is missing, so it is created first.
             System.IO.Directory.CreateDirectory("C:\Torberio-ERP\TRF")

@@ -74,6 +74,7 @@ Public Class Excel_BL
             Dim primera = True
             For Each fila In Cargar(zip.GetEntry(parte)).Descendants(Ns + "row")
                 Dim valores As New Dictionary(Of Integer, String)
+                Dim n = -1
                 For Each c In fila.Elements(Ns + "c")
                     Dim v = c.Element(Ns + "v")
                     Dim texto As String
@@ -82,7 +83,9 @@ Public Class Excel_BL
                         Case "inlineStr" : texto = String.Concat(c.Descendants(Ns + "t").Select(Function(t) t.Value))
                         Case Else : texto = If(v Is Nothing, Nothing, v.Value)
                     End Select
-                    valores(Columna(CStr(c.Attribute("r")))) = texto
+                    ' A cell may leave out its reference (r): it then follows the one before it.
+                    n = If(c.Attribute("r") Is Nothing, n + 1, Columna(CStr(c.Attribute("r"))))
+                    valores(n) = texto
                 Next
                 If valores.Count = 0 Then Continue For
                 If primera Then

@@ -189,4 +189,67 @@ Public Class PantallasInventarioReposicionTests
         Assert.Equal(20D, CDec(Ejecutar("SELECT costo_movimiento FROM detalle_kardex WHERE idkardex = @k", "@k", salida)))
     End Sub
 
+    ''' <summary>Importar Reposiciones, type 1: a workbook in the screen's template (Local Origen, Local Destino, sku, cantidad) asking 12 of a product
+    ''' the CD has 10 of, imported and processed, gives a transfer for the destination store whose line has 10 assigned.</summary>
+    <Fact>
+    Public Sub ImportarReposicionesDeSuPlantillaGrabaLaTransferencia()
+        Dim p = Producto(Today.AddDays(-1))
+        Dim hoja = IO.Path.Combine(IO.Path.GetTempPath(), p & ".xlsx")
+        Dim plantilla As New DataTable
+        For Each c In {"Local Origen", "Local Destino", "sku", "cantidad"} : plantilla.Columns.Add(c) : Next
+        plantilla.Rows.Add("999", "001", p, "12")
+        Using g As New DevExpress.XtraGrid.GridControl With {.MainView = New DevExpress.XtraGrid.Views.Grid.GridView, .DataSource = plantilla}
+            g.ExportToXlsx(hoja)
+        End Using
+        ' the import dialog's Abrir, and the file typed into the file dialog it opens
+        Dim abierto = False
+        Dim importar As EventHandler = Sub(s, e)
+                                           For Each f In Application.OpenForms.OfType(Of ImportarTransferencias).Where(Function(x) Not abierto).ToList()
+                                               abierto = True
+                                               f.Abrir()
+                                               f.Aceptar()
+                                               If f.Tag <> "1" Then f.Salir()
+                                           Next
+                                       End Sub
+        Dim archivo As EventHandler = Sub(s, e)
+                                          For Each f In Application.OpenForms.OfType(Of ImportarTransferencias).ToList()
+                                              Dim d As FileDialog = Ctl(f, "OpenFileDialog1")
+                                              Dim campo = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d)
+                                              If Not CType(campo("form"), Form).Visible Then Continue For
+                                              CType(campo("fileNameComboBox"), ComboBox).Text = hoja
+                                              CType(campo("openSaveButton"), Button).PerformClick()
+                                          Next
+                                      End Sub
+        Using t1 As New Timer With {.Interval = 200}, t2 As New Timer With {.Interval = 200}
+            AddHandler t1.Tick, importar
+            AddHandler t2.Tick, archivo
+            t1.Start() : t2.Start()
+            Using pantalla As New ReposicionesImportar2
+                pantalla.Show()
+                Ctl(pantalla, "cboTipoTransferencia").EditValue = 1
+                pantalla.Importar()
+                Confirmando(Sub() Ctl(pantalla, "btnProcesar").PerformClick())
+                Esperar(Function() pantalla.IsDisposed OrElse Not pantalla.Visible)
+            End Using
+        End Using
+        IO.File.Delete(hoja)
+        Assert.Equal("2 1 12 10", Convert.ToString(Ejecutar("SELECT string_agg(c.idlocal || ' ' || c.idtipo || ' ' || CAST(d.cantidad AS int) || ' ' || CAST(d.cantidad_asignada AS int), ';') " &
+                                               "FROM reposicion_detalle d JOIN reposicion_cabecera c ON c.idreposicion = d.idreposicion WHERE d.codigo_producto = @p", "@p", p)))
+    End Sub
+
+    ''' <summary>Importar Reposiciones > Plantilla writes the template's columns, not those of the transfer list its grid was designed with.</summary>
+    <Fact>
+    Public Sub PlantillaDeImportarReposicionesLlevaSusColumnas()
+        IO.Directory.CreateDirectory("C:/Torberio-ERP/TRF")   ' the folder where Mono writes the code's C:\Torberio-ERP\TRF\ files
+        IO.File.Delete("C:/Torberio-ERP/TRF/Plantilla_Transferencias.xls")
+        Using pantalla As New ReposicionesImportar2
+            pantalla.Show()
+            Try
+                Ctl(pantalla, "btnPlantilla").PerformClick()
+            Catch ex As System.ComponentModel.Win32Exception   ' opening the sheet written (README: Process.Start of a document under Mono)
+            End Try
+        End Using
+        Assert.Contains(">Local Origen<", IO.File.ReadAllText("C:/Torberio-ERP/TRF/Plantilla_Transferencias.xls"))
+    End Sub
+
 End Class
