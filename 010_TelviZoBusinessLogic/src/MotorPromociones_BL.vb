@@ -257,9 +257,18 @@ Public Class MotorPromociones_BL
 
 #Region "Point of sale"
 
-    ''' <summary>The promotions in force today at the branch, each with its rules.</summary>
+    ''' <summary>The promotions in force today at the branch, each with its rules. The point of sale looks their seasons and product types
+    ''' (IDITEM), categories/lines and product lists (FLAG_LISTA_NEGRA 1: the black list) up by IDMOTOR in General.PromocionesActivas_*.</summary>
     Public Function TraerPromocionesDelDiaPorSucursal(ByVal IdEmpresa As Object, ByVal IdSucursal As Object) As List(Of MotorPromociones_BE)
-        Return Promociones(Cabecera & " WHERE " & Vigente & EnSucursal & " ORDER BY m.idmotor", "@dia", Date.Today, "@emp", Id(IdEmpresa), "@suc", Id(IdSucursal))
+        Dim p() As Object = {"@dia", Date.Today, "@emp", Id(IdEmpresa), "@suc", Id(IdSucursal)}
+        Dim DeLasVigentes = " x JOIN motor_promocion m ON m.idmotor = x.idmotor WHERE " & Vigente & EnSucursal
+        General.PromocionesActivas_promParamCaractTable = Datos.Tabla("SELECT x.idmotor AS IDMOTOR, x.idmotor_parametro AS IDMOTOR_PARAMETRO, x.valor AS IDITEM " &
+                                                                      "FROM motor_promocion_parametro_caracteristica" & DeLasVigentes, p)
+        General.PromocionesActivas_promCategLineaTable = Datos.Tabla("SELECT x.idmotor AS IDMOTOR, x.secuencia AS SECUENCIA, x.idcategoria AS IDCATEGORIA, x.idlinea AS IDLINEA, " &
+                                                                     "x.descuento AS DESCUENTO FROM motor_promocion_categoria_linea" & DeLasVigentes, p)
+        General.PromocionesActivas_promProdTable = Datos.Tabla("SELECT x.idmotor AS IDMOTOR, x.codigo_producto AS CODIGO_PRODUCTO, CASE WHEN x.lista = 'N' THEN 1 ELSE 0 END AS FLAG_LISTA_NEGRA, " &
+                                                               "x.descuento AS DESCUENTO, x.precio_oferta AS PRECIO_OFERTA FROM motor_promocion_producto" & DeLasVigentes & " AND x.lista IN ('B', 'N')", p)
+        Return Promociones(Cabecera & " WHERE " & Vigente & EnSucursal & " ORDER BY m.idmotor", p)
     End Function
 
     ''' <summary>The birthday promotions in force at the branch on the day that the customer may use (the day falls within the days before and after

@@ -36,6 +36,12 @@ Module Pantalla
         End Using
     End Sub
 
+    ''' <summary>The "Error" windows open now (the alerts a screen shows for an exception). An earlier test's alerts stay open until a message loop
+    ''' runs their timer, so they close while a later screen opens: a test compares the windows, not their count.</summary>
+    Function Errores() As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = "Error").ToList()
+    End Function
+
     ''' <summary>Adds a line of the quantity for each product to the table of the screen's grid GridControl1, as its product picker would.</summary>
     Sub Lineas(pantalla As Form, cantidad As Decimal, ParamArray productos() As String)
         Dim tabla = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)

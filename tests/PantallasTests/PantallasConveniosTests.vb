@@ -27,18 +27,17 @@ Public Class PantallasConveniosTests
     <InlineData("VentaRapidaRetail")>
     <InlineData("VentaRapidaRetailEC")>
     Public Sub Venta_abre_sin_error_y_toma_un_convenio_con_una_linea(ByVal formulario As String)
-        Dim errores = Function() Application.OpenForms.Cast(Of Form).Count(Function(f) f.Text = "Error")
-        Dim antes = errores()
+        Dim antes = Errores()
         Using principal As New Principal
             principal.Show()
             Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = formulario))
-            Assert.Equal(antes, errores())
+            Assert.Empty(Errores().Except(antes))
             ' The campaigns a payment with points, vouchers or the preferential discount records its discount under.
             Assert.Single(CType(Ctl(pantalla, "TBPromociones"), DataTable).Select("flag_puntos = 'S'"))
             Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
             Ctl(pantalla, "cbConvenios").EditValue = 1
             Application.DoEvents()
-            Assert.Equal(antes, errores())
+            Assert.Empty(Errores().Except(antes))
             Assert.Equal(1, CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & Venta.Producto & "'").Length)
         End Using
     End Sub

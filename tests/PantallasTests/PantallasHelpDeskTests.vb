@@ -51,11 +51,10 @@ Public Class PantallasHelpDeskTests
     ''' <summary>Help Desk > Clientes > Editar: the customer's dialog loads with no error and shows its data.</summary>
     <Fact>
     Public Sub Cliente_de_help_desk_abre_con_sus_datos()
-        Dim errores = Function() Application.OpenForms.Cast(Of Form).Count(Function(f) f.Text = "Error")
-        Dim antes = errores()
+        Dim antes = Errores()
         Using dialogo As New HD_ClienteEdit With {.Id_Registro = 15}
             dialogo.Show()
-            Assert.Equal(antes, errores())
+            Assert.Empty(Errores().Except(antes))
             Assert.Equal("20601234565", CStr(Ctl(dialogo, "txtNroDoc").EditValue))
         End Using
     End Sub

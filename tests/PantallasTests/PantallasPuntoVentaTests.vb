@@ -91,6 +91,45 @@ Public Class PantallasPuntoVentaTests
         End Try
     End Sub
 
+    ''' <summary>A promotion limited to a season (Motor de Promociones: Temporadas) prices a line of a product of that season in the Ecuador
+    ''' quick sale: the point of sale finds the promotion's seasons by IDMOTOR among those of the promotions in force.</summary>
+    <Fact>
+    Public Sub Venta_rapida_EC_descuenta_la_linea_con_la_promocion_de_su_temporada()
+        Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL
+        Dim producto = "PT" & (Now.Ticks Mod 100000000).ToString
+        Dim temporada = CInt(Ejecutar("SELECT MIN(i.iditem) FROM caracteristica c JOIN caracteristica_item i ON i.idcaracteristica = c.idcaracteristica WHERE c.identificador = 'TEMPORADAS'"))
+        Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_categoria, codigo_linea, precio, codigo_estado) VALUES (@c, 'PRODUCTO DE TEMPORADA', '01', 1, 1, 50, '01')", "@c", producto)
+        Ejecutar("INSERT INTO producto_caracteristica (codigo_producto, idcaracteristica, iditem) SELECT @c, idcaracteristica, iditem FROM caracteristica_item WHERE iditem = @t", "@c", producto, "@t", temporada)
+        Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = "TEMPORADA PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01",
+            .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1), .PORC_DESCUENTO_MINIMO = 20}
+        Dim Parametros = BL.TraerParametros(0)
+        Dim p = Parametros.NewRow()
+        p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_TEMPORADAS") = "S"
+        Parametros.Rows.Add(p)
+        Dim Temporadas = BL.TraerParametrosCaracteristicas(0, 0)
+        Temporadas.Rows.Add(0, 1, temporada)
+        Dim Sucursales = BL.TraerSucursales(0)
+        Sucursales.Rows.Add(0, 1, 1)
+        Assert.True(BL.Nuevo(BE, Parametros, Temporadas, Sucursales, BL.TraerCategoriasLineas(0), BL.TraerDNI(0), BL.TraerConvenios(0), BL.TraerMarcas(0),
+                             BL.TraerProductos(0), BL.TraerProductosListaNegra(0), BL.TraerCombo(0), BL.TraerGrupo(0), BL.TraerCategoriasLineas2(0), BL.TraerProductos2(0), BL.TraerFormaPago(0)))
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetailEC"))
+                Dim antes = Errores()
+                Ctl(pantalla, "busGeneral").Codigo = producto
+                Assert.Empty(Errores().Except(antes))
+                Dim linea = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & producto & "'").Single()
+                Assert.Equal(BE.IDMOTOR, CInt(linea("idmotor")))
+                Assert.Equal(20D, CDec(linea("porc_descuento")))
+            End Using
+        Finally
+            BL.Eliminar(BE.IDMOTOR)
+            Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", "@c", producto)
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", producto)
+        End Try
+    End Sub
+
     ''' <summary>A new loan of assets (Comodato > Nuevo) and the asset form: header fields with their captions above the grid, the bar on its dock.</summary>
     <Fact>
     Public Sub Comodato_y_activo_muestran_la_cabecera_y_su_barra()
