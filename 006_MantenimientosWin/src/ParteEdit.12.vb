@@ -278,7 +278,7 @@ Partial Public Class ParteEdit
             If IIf(IsDBNull(cbMovimiento.GetColumnValue("flag_itinerante")), "N", cbMovimiento.GetColumnValue("flag_itinerante")) = "S" Then
 
                 gbDatosAdicionales.Visible = True
-                cboGeneral.TipoBusqueda = General.eBusqueda_Nuevo.linea
+                cboGeneral.TipoBusqueda = General.eBusqueda_Nuevo.OrdenDespacho
                 cboGeneral.Filtro = "isnull(a.flag_logistica,'N')<>'S'"
                 cboGeneral.Visible = True
                 lblVarios.Visible = True

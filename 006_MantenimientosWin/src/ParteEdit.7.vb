@@ -85,7 +85,8 @@ Partial Public Class ParteEdit
         ' A DBNull emission point becomes 0; the value is read from the first row of the branch
         ' lookup.
         If Val(cboSucursal.Codigo) > 0 Then BE.Codigo_punto_emision = IIf(IsDBNull(cboSucursal.Tabla.Rows(0)("codigo_punto_emision")), 0, cboSucursal.Tabla.Rows(0)("codigo_punto_emision"))
-        If General.CredencialSistema = eCredencial.SPM_MADERA Then BE.Iddistribucion = IIf(cboGeneral.Codigo = "", 0, cboGeneral.Codigo)
+        ' The box holds an order (OD) for this credential, or where the itinerant movement made it the OD finder.
+        If General.CredencialSistema = eCredencial.SPM_MADERA OrElse cboGeneral.TipoBusqueda = General.eBusqueda_Nuevo.OrdenDespacho Then BE.Iddistribucion = IIf(cboGeneral.Codigo = "", 0, cboGeneral.Codigo)
 
         BE.Codigo_Documento_Factura = busDocumentoFactura.Codigo
         ' With a series the number is saved as "series-number", for example "F001-123"; without

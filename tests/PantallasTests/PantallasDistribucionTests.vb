@@ -112,11 +112,8 @@ Public Class PantallasDistribucionTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub Analisis_de_distribucion_lista_las_guias_de_las_ordenes()
-        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA ANALISIS"})
-        OrdenDistribucion_BL.activarOD(od)
-        ' The guide carries its order: Mov. Internos with the itinerant exit (41), the OD picked in its box, 4 units picked in its product list.
+    ''' <summary>Runs the action picking 4 units of 1000100002 in the product list (ProductosInvetarios) it opens, answering Sí to its confirmations.</summary>
+    Private Shared Sub Eligiendo(accion As Action)
         Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
                                    For Each f In Application.OpenForms.OfType(Of ProductosInvetarios).Where(Function(x) x.Visible).ToList()
@@ -131,14 +128,43 @@ Public Class PantallasDistribucionTests
                                    Next
                                End Sub
             t.Start()
-            Using pantalla As New ParteEditMovInternos With {.IdRegistro = 0, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 1}
-                pantalla.Show()
-                Ctl(pantalla, "cbMovimiento").EditValue = 41
-                Ctl(pantalla, "cboGeneral").Codigo = CStr(od)
-                Ctl(pantalla, "btnNuevo").PerformClick()
-                pantalla.Grabar()
-            End Using
+            accion()
         End Using
+    End Sub
+
+    ''' <summary>A guide of ParteEdit (Guías Corporativas) with the itinerant exit (41): its OD box finds the activated order, and the guide carries it.</summary>
+    <Fact>
+    Public Sub Guia_itinerante_lleva_la_orden_de_su_casilla_OD()
+        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA GUIA"})
+        OrdenDistribucion_BL.activarOD(od)
+        Dim glosa = "GUIA OD " & Now.Ticks
+        Eligiendo(Sub()
+                      Using pantalla As New ParteEdit With {.IdRegistro = 0, .Codigo_Documento = "005", .idalmacen = 1, .origenForm = 3}
+                          pantalla.Show()
+                          Ctl(pantalla, "cbMovimiento").EditValue = 41
+                          Ctl(pantalla, "cboGeneral").Codigo = CStr(od)
+                          Ctl(pantalla, "txtObs").EditValue = glosa
+                          Ctl(pantalla, "btnNuevo").PerformClick()
+                          pantalla.Grabar()
+                      End Using
+                  End Sub)
+        Assert.Equal(od, CInt(Ejecutar("SELECT iddistribucion FROM kardex WHERE glosa = @g", "@g", glosa)))
+    End Sub
+
+    <Fact>
+    Public Sub Analisis_de_distribucion_lista_las_guias_de_las_ordenes()
+        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA ANALISIS"})
+        OrdenDistribucion_BL.activarOD(od)
+        ' The guide carries its order: Mov. Internos with the itinerant exit (41), the OD picked in its box, 4 units picked in its product list.
+        Eligiendo(Sub()
+                      Using pantalla As New ParteEditMovInternos With {.IdRegistro = 0, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 1}
+                          pantalla.Show()
+                          Ctl(pantalla, "cbMovimiento").EditValue = 41
+                          Ctl(pantalla, "cboGeneral").Codigo = CStr(od)
+                          Ctl(pantalla, "btnNuevo").PerformClick()
+                          pantalla.Grabar()
+                      End Using
+                  End Sub)
         Assert.Equal(CStr(od), CStr(Ejecutar("SELECT iddistribucion FROM kardex WHERE iddistribucion = @od AND idmovimiento = 41", "@od", CStr(od))))
         Using pantalla As New AnalisisDistribucion
             pantalla.Show()
