@@ -262,9 +262,9 @@ Public Class ReposicionesImportar2
         Dim Productos As New Collection
         Dim categoria As Integer
         Dim resultado As Decimal
-        Dim DataTableTest As DataTable = PivotGridControl1.DataSource
-        ' These columns are added to the same table the pivot shows (TB), so the check can run
-        ' only once per imported table. A second call throws because the column already exists.
+        ' A copy of the table the pivot shows: the check runs on the worker thread, and the pivot
+        ' redraws on every change of its table. The columns are added to the copy, which becomes TB.
+        Dim DataTableTest As DataTable = CType(PivotGridControl1.DataSource, DataTable).Copy()
         DataTableTest.Columns.Add("stock", GetType(Integer))
         DataTableTest.Columns.Add("categoria")
         DataTableTest.AcceptChanges()
@@ -319,7 +319,7 @@ Public Class ReposicionesImportar2
         Dim resultado As Decimal
         Dim idAlmacenLocal As Integer
 
-        Dim DataTableTest As DataTable = PivotGridControl1.DataSource
+        Dim DataTableTest As DataTable = CType(PivotGridControl1.DataSource, DataTable).Copy()
         DataTableTest.Columns.Add("stock", GetType(Integer))
         DataTableTest.Columns.Add("categoria")
         DataTableTest.AcceptChanges()
