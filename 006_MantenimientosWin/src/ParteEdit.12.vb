@@ -280,6 +280,8 @@ Partial Public Class ParteEdit
                 gbDatosAdicionales.Visible = True
                 cboGeneral.TipoBusqueda = General.eBusqueda_Nuevo.OrdenDespacho
                 cboGeneral.Filtro = "isnull(a.flag_logistica,'N')<>'S'"
+                ' A saved guide's order (OD) is shown again, as a transfer's destination warehouse is.
+                cboGeneral.Codigo = BE.Iddistribucion
                 cboGeneral.Visible = True
                 lblVarios.Visible = True
                 lblVarios.Text = "OD :"

@@ -224,6 +224,8 @@ Partial Public Class ParteEditMovInternos
                 cboGeneral.TipoBusqueda = eBusqueda_Nuevo.OrdenDespacho
                 ' Orders whose logistics flag is null count as not "S" and are offered.
                 cboGeneral.Filtro = "isnull(a.flag_logistica,'N')<>'S'"
+                ' A saved guide's order (OD) is shown again, as a transfer's destination warehouse is.
+                cboGeneral.Codigo = BE.Iddistribucion
                 cboGeneral.Visible = True
                 lblVarios.Visible = True
                 lblVarios.Text = "OD :"

@@ -9,7 +9,7 @@ Public Class Kardex_BL
     Friend Const Cabecera As String = "SELECT a.idkardex, a.idempresa, a.idalmacen, al.almacen, a.codigo_documento, a.numero_serie, a.numero_documento, " &
         "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha, a.fecha_traslado, a.idmovimiento, " &
         "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, COALESCE(NULLIF(a.nombre, ''), (SELECT pp.persona FROM persona pp WHERE pp.idpersona = a.idpersona)) AS persona, a.codigo_moneda, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
-        "a.idkardex_referencia, a.idkardex_origen, a.idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, " &
+        "a.idkardex_referencia, a.idkardex_origen, a.idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, a.iddistribucion, " &
         "a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, a.flag_recepcionado, a.obs_recepcionado, " &
         "a.flag_consignacion, a.flag_impreso, a.folio, a.glosa, a.codigo_estado, e.estado, a.idvoucher, a.usuario_creador, a.idauditoria, " &
         "(SELECT SUM(x.cantidad) FROM detalle_kardex x WHERE x.idkardex = a.idkardex) AS cantidad " &
@@ -135,7 +135,7 @@ Public Class Kardex_BL
             l.Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, precio_unitario, costo_movimiento, costo_movimientod, " &
                 "precio_venta, importe_total, idorden, idrequerimiento, idsolicitud, idpedido, idseparacion, idkardex_referencia, idmaquinaria, partida, numero_lote, " &
                 "glosa_detalle, porc_descuento, importe_subtotal, importe_impuesto, codigo_estado) VALUES (@k, @n, @Codigo_Producto, @Codigo_UniMed, @Cantidad, @Precio_Unitario, @Costo_Movimiento, @Costo_MovimientoD, " &
-                "@Precio_venta, @Importe_total, NULLIF(@IdOrden, 0), NULLIF(@IdRequerimiento, 0), NULLIF(@Idsolicitud, 0), NULLIF(@idpedido, 0), NULLIF(@Idseparacion, 0), " &
+                "@Precio_venta, @Importe_total, @IdOrden, @IdRequerimiento, NULLIF(@Idsolicitud, 0), NULLIF(@idpedido, 0), NULLIF(@Idseparacion, 0), " &
                 "NULLIF(@Idkardex_referencia, 0), NULLIF(@Idmaquinaria, 0), @Partida, @numero_lote, @Glosa_detalle, @Porc_descuento, @Importe_subtotal, @Importe_impuesto, COALESCE(@Codigo_Estado, '01'))",
                 Datos.DeBE(d, "@k", BE.IdKardex, "@n", If(d.Secuencia > 0, d.Secuencia, n)))
         Next

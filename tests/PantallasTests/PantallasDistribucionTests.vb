@@ -151,6 +151,36 @@ Public Class PantallasDistribucionTests
         Assert.Equal(od, CInt(Ejecutar("SELECT iddistribucion FROM kardex WHERE glosa = @g", "@g", glosa)))
     End Sub
 
+    ''' <summary>A saved itinerant guide (41) opened again in ParteEdit and in Mov. Internos shows its OD in the box, and Grabar saves the change
+    ''' (its lines, saved with no purchase order or requirement, are read back with them).</summary>
+    <Fact>
+    Public Sub Guia_itinerante_guardada_muestra_su_OD_y_se_vuelve_a_grabar()
+        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA REGRABAR"})
+        OrdenDistribucion_BL.activarOD(od)
+        For Each abrir In {Function(id As Integer) CType(New ParteEdit With {.IdRegistro = id, .Codigo_Documento = "005", .idalmacen = 1, .origenForm = 3}, Form),
+                           Function(id As Integer) CType(New ParteEditMovInternos With {.IdRegistro = id, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 1}, Form)}
+            Dim glosa = "REGRABAR " & Now.Ticks, id = 0
+            Eligiendo(Sub()
+                          Using pantalla = abrir(0)
+                              pantalla.Show()
+                              Ctl(pantalla, "cbMovimiento").EditValue = 41
+                              Ctl(pantalla, "cboGeneral").Codigo = CStr(od)
+                              Ctl(pantalla, "txtObs").EditValue = glosa
+                              Ctl(pantalla, "btnNuevo").PerformClick()
+                              CallByName(pantalla, "Grabar", CallType.Method)
+                              id = CInt(CallByName(pantalla, "IdRegistro", CallType.Get))
+                          End Using
+                          Using pantalla = abrir(id)
+                              pantalla.Show()
+                              Assert.Equal(CStr(od), CStr(Ctl(pantalla, "cboGeneral").Codigo))
+                              Ctl(pantalla, "txtObs").EditValue = glosa & " B"
+                              CallByName(pantalla, "Grabar", CallType.Method)
+                          End Using
+                      End Sub)
+            Assert.Equal(glosa & " B", CStr(Ejecutar("SELECT glosa FROM kardex WHERE idkardex = @k AND iddistribucion = @od", "@k", id, "@od", od)))
+        Next
+    End Sub
+
     <Fact>
     Public Sub Analisis_de_distribucion_lista_las_guias_de_las_ordenes()
         Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA ANALISIS"})
