@@ -71,6 +71,7 @@ Public Class DocumentosMotivosEdit
                 chkContraPreVentas.EditValue = BE.flag_preventa
                 rgDescuentos.EditValue = BE.flag_descuento
                 chkAdelantada.EditValue = BE.flag_diferida
+                chkRequiereReferenca.EditValue = BE.flag_requiere_factura
                 chkPorConsignacion.EditValue = BE.flag_consignacion
                 rgDocumentoAlmacen.EditValue = BE.codigo_documento_almacen
             End If
@@ -145,6 +146,8 @@ Public Class DocumentosMotivosEdit
         BE.flag_contra_guia = chkContraGuia.EditValue
         BE.flag_contra_stock = chkContraStock.EditValue
         BE.flag_preventa = chkContraPreVentas.EditValue
+        BE.flag_diferida = chkAdelantada.EditValue
+        BE.flag_requiere_factura = chkRequiereReferenca.EditValue
         BE.flag_descuento = rgDescuentos.EditValue
         BE.flag_contra_pedido = chkContraPedido.EditValue
         BE.codigo_documento_almacen = rgDocumentoAlmacen.EditValue

@@ -103,6 +103,8 @@ Public Class Documento_BL
 
     Public Shared Function NuevoMotivo(ByVal BE As Documento_BE.MotivosBE) As Boolean
         BE.IdAuditoria = Datos.Auditar(BE.IdAuditoria, "CREACION")
+        If String.IsNullOrEmpty(BE.codigo_motivo) Then BE.codigo_motivo = CStr(Datos.Escalar("SELECT LPAD(CAST(COALESCE(MAX(CAST(codigo_motivo AS int)), 0) + 1 AS varchar(5)), 2, '0') " &
+            "FROM documento_motivo WHERE codigo_documento = @c AND codigo_motivo ~ '^[0-9]+$'", "@c", BE.codigo_documento))
         Return Datos.Ejecutar("INSERT INTO documento_motivo (" & ColumnasMotivo & ") VALUES (" & Parametros(ColumnasMotivo) & ")",
                               Datos.DeBE(BE, "@codigo_estado", If(BE.codigo_estado, "01"))) > 0
     End Function

@@ -160,6 +160,56 @@ Public Class PantallasKTests
     End Sub
 
     <Fact>
+    Public Sub MotivoNuevoDeLaBoletaFacturaElPedidoWebSinRuc()
+        ' A reason added on the documents screen (no code of its own, the other checks left unticked) for the receipt of a web order without RUC.
+        Dim nombre = "WEB " & Now.Ticks Mod 100000000
+        Using motivo As New DocumentosMotivosEdit With {.Codigo_documento = "003"}
+            motivo.Show()
+            Ctl(motivo, "txtMotivo").EditValue = nombre
+            Ctl(motivo, "chkContraGuia").EditValue = "S"
+            motivo.guardar()
+        End Using
+        Dim codigo = Ejecutar("SELECT codigo_motivo FROM documento_motivo WHERE codigo_documento = '003' AND motivo = @m", "@m", nombre)
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 1, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2, .CODIGO_MONEDA = "01",
+            .CODIGO_FORPAG = "001", .CODIGO_DOCUMENTO_GENERAR = "003", .IMPORTE_TOTAL = 59,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 1, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 59}})}
+        Dim BL As New Pedidos_BL
+        BL.nuevo(BE)
+        BL.envioAprobacion(BE.IDPEDIDO, "ADMIN")
+        BL.aprobarPedido(BE.IDPEDIDO, 0)
+        Dim idt As Object = Nothing
+        Try
+            Assert.NotNull(codigo)
+            Using pantalla As New FacturarPedidos
+                pantalla.Show()
+                Dim tb = BL.TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & BE.IDPEDIDO)
+                pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+                Ctl(pantalla, "gcPrincipal").DataSource = tb
+                pantalla.verDetalle()
+                Dim hasta = Now.AddSeconds(20)
+                While Ctl(pantalla, "gvDetalle").RowCount = 0 AndAlso Now < hasta
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+                ' Against a guide: no warehouse movement to choose (a check left unticked, read as empty, stopped the reason's setup before).
+                Ctl(pantalla, "cboMotivo").EditValue = codigo
+                Assert.False(Ctl(pantalla, "cbMovimiento").Enabled)
+                pantalla.Grabar_Venta()
+                idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+                Assert.Equal("003", Ejecutar("SELECT codigo_documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt))
+            End Using
+        Finally
+            If idt IsNot Nothing Then
+                Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @t", "@t", idt)
+                Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt)
+            End If
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM documento_motivo WHERE codigo_documento = '003' AND motivo = @m", "@m", nombre)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FacturarPedidosLinioMuestraSoloLasLineasDeLaEmpresa()
         Using pantalla As New FacturarPedidosLinio
             pantalla.Show()
