@@ -111,13 +111,16 @@ Public Class Documento_Caja_BL
     End Function
 
     ''' <summary>Cancels (12, on the day) the credit document whose payments (but the credit form 017), each in the document's currency at its
-    ''' exchange rate, reach its total; one not yet paid off stays pending (09).</summary>
+    ''' exchange rate, reach its total; one not yet paid off stays pending (09). A wholesale document's (flag_pos 'N') payments are its collections
+    ''' (movimiento_documento, not annulled: those of the receivables' Ver Cancelacion with the copies of these), as the receivables count them.</summary>
     Friend Shared Sub Saldar(l As Datos.Lote, id As Integer)
         l.Ejecutar("UPDATE cabecera_documento c SET importe_acuenta = p.pagado, codigo_estado = CASE WHEN p.pagado >= c.importe_total THEN '12' ELSE '09' END, " &
                    "fecha_cancelacion = CASE WHEN p.pagado >= c.importe_total THEN CURRENT_TIMESTAMP END FROM (SELECT COALESCE(SUM(CASE " &
                    "WHEN COALESCE(y.codigo_moneda, '01') = COALESCE(d.codigo_moneda, '01') THEN y.importe_total WHEN y.codigo_moneda = '02' THEN y.importe_total * y.tipo_cambio " &
-                   "ELSE y.importe_total / NULLIF(y.tipo_cambio, 0) END), 0) AS pagado FROM movimiento_caja_venta y JOIN cabecera_documento d ON d.idtransaccion = y.idtransaccion " &
-                   "WHERE y.idtransaccion = @id AND y.codigo_forma_pagoventa <> '017') p WHERE c.idtransaccion = @id", "@id", id)
+                   "ELSE y.importe_total / NULLIF(y.tipo_cambio, 0) END), 0) + (SELECT COALESCE(SUM(CASE WHEN d.codigo_moneda = '02' THEN m.importe_me ELSE m.importe_mn END), 0) " &
+                   "FROM movimiento_documento m JOIN cabecera_documento d ON d.idtransaccion = m.idtransaccion WHERE m.idtransaccion = @id AND m.codigo_estado <> '05' AND d.flag_pos = 'N') AS pagado " &
+                   "FROM movimiento_caja_venta y JOIN cabecera_documento d ON d.idtransaccion = y.idtransaccion " &
+                   "WHERE y.idtransaccion = @id AND y.codigo_forma_pagoventa <> '017' AND d.flag_pos <> 'N') p WHERE c.idtransaccion = @id", "@id", id)
     End Sub
 
     Friend Shared Sub Partes(Documento As Object, ByRef Serie As Integer, ByRef Numero As Integer)

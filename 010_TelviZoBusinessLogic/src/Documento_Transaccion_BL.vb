@@ -245,11 +245,15 @@ Public Class Documento_Transaccion_BL
             Datos.DeBE(m, "@id", m.idtransaccion, "@fc", If(IsDate(m.fecha_cobranza), CDate(m.fecha_cobranza), Nothing)))
     End Sub
 
-    ''' <summary>Records the collections given (route liquidation): each on its document.</summary>
+    ''' <summary>Records the collections given (route liquidation, Ver Cancelacion): each on its document, whose amount collected and
+    ''' state follow (Documento_Caja_BL.Saldar, as a collection of Facturacion leaves them).</summary>
     Public Shared Function registraMovimientos(ByVal Lista As List(Of Documento_Transaccion_BE.MovimientoBE)) As Boolean
         Using l As New Datos.Lote()
             For Each m In Lista
                 GrabarMovimiento(l, m)
+            Next
+            For Each id In Lista.Select(Function(m) m.idtransaccion).Distinct()
+                Documento_Caja_BL.Saldar(l, id)
             Next
             l.Confirmar()
         End Using
@@ -257,8 +261,13 @@ Public Class Documento_Transaccion_BL
     End Function
 
     Public Shared Function EliminaMovimiento(ByVal IdTransaccion As Object, ByVal Movimiento As Object) As Boolean
-        Return Datos.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idtransaccion = @id AND movimiento = @m",
-                              "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0)))) > 0
+        Using l As New Datos.Lote()
+            Dim n = l.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idtransaccion = @id AND movimiento = @m",
+                               "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0))))
+            Documento_Caja_BL.Saldar(l, CInt(Val(If(IdTransaccion, 0))))
+            l.Confirmar()
+            Return n > 0
+        End Using
     End Function
 
     Public Shared Function Contar_Registro_Movimientos(ByVal Movimiento As Object, ByVal IdTransaccion As Object) As Integer

@@ -97,6 +97,40 @@ Public Class PantallasFinanzasTests
         Assert.StartsWith("IN-", CStr(Documento_Transaccion_BL.Listar_Todos_Cabecera_Credito(Today, Today, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("comprobante_cobranza")))
     End Sub
 
+    ''' <summary>A collection of Ver Cancelación (298) counts in Facturación (299): its list and screen offer what is left, a later collection there
+    ''' keeps it, and the rest collected in 298 cancels the document (12), which leaves the list.</summary>
+    <Fact>
+    Public Sub CobranzaDeCancelacionCuentaEnFacturacion()
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 100D,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
+            .Precio_Unitario = 100D, .Importe_Total = 100D}})}
+        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Dim Cancelar = Sub(importe As Decimal)
+                           Using F As New Tran_Documento_Cancelacion
+                               F.IdRegistro = doc.IdTransaccion
+                               F.Show()
+                               Ctl(F, "txtImporte").EditValue = importe
+                               Ctl(F, "btnGrabar").PerformClick()
+                           End Using
+                       End Sub
+        Dim Pendiente = Function() Busqueda_Nuevo_BL.Listar("", "", 9502, False, True).Select("codigo_movimiento_caja=" & doc.IdTransaccion)
+        Cancelar(40D)
+        Dim fila = Pendiente()(0)
+        Assert.Equal(60D, CDec(fila("pendiente")))
+        Using F As New Tran_Cuentas_x_Cobrar_DetalleDoc
+            F.Codigo_Movimiento_Caja = doc.IdTransaccion : F.Pendiente = CDec(fila("pendiente"))   ' as the menu's list (Principal.Elegir) sets them
+            F.Show()
+            Assert.Equal(60D, CDec(Ctl(F, "s_recibir").Text))
+        End Using
+        Documento_Caja_BL.NuevoMovimiento(New Documento_Caja_BE With {.Codigo_Movimiento_Caja = doc.IdTransaccion, .Movimientos = New List(Of Documento_Caja_BE.MovimientoBE) From {
+            New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = "001", .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 20D, .Fecha = Today}}}, Nothing)
+        Assert.Equal(40D, CDec(Pendiente()(0)("pendiente")))
+        Cancelar(40D)
+        Assert.Empty(Pendiente())
+        Assert.Equal("12", Documento_Transaccion_BL.Obtener_Cabecera_Light(doc.IdTransaccion).Codigo_Estado)
+    End Sub
+
     ''' <summary>Compra (294) from the menu: a new line starts on its calculation type and computes its tax at the month's IGV.</summary>
     <Fact>
     Public Sub LineaDeCompraCalculaSuImpuesto()
