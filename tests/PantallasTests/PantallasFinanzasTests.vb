@@ -10,6 +10,16 @@ Public Class PantallasFinanzasTests
         Entorno.Iniciar()
     End Sub
 
+    ''' <summary>A credit invoice (30 days) of one line for the amount, as Reg. Doc. Ventas saves it.</summary>
+    Private Shared Function VentaAlCredito(importe As Decimal) As Documento_Transaccion_BE
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
+            .Precio_Unitario = importe, .Importe_Total = importe}})}
+        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Return doc
+    End Function
+
     ''' <summary>Compensación (293), No Registrado: a Haber line comes back negative, so it cancels a Debe line of the same amount.</summary>
     <Fact>
     Public Sub LineaAlHaberDeCompensacionVuelveNegativa()
@@ -77,11 +87,7 @@ Public Class PantallasFinanzasTests
     ''' <summary>Contabilizar Ventas Crédito (319): a collection of Ver Cancelación (298) is posted with its cash on the debit, and the list shows its voucher.</summary>
     <Fact>
     Public Sub CobranzaDeCreditoSeContabilizaConSuDebe()
-        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
-            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 59D,
-            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
-            .Precio_Unitario = 59D, .Importe_Total = 59D}})}
-        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Dim doc = VentaAlCredito(59D)
         ' What Tran_Documento_Cancelacion.Grabar records.
         Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
             .idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_forma_pagoventa = "001", .codigo_moneda = "01", .tipo_cambio = 3.75D, .importe = 12.5D,
@@ -101,11 +107,7 @@ Public Class PantallasFinanzasTests
     ''' keeps it, and the rest collected in 298 cancels the document (12), which leaves the list.</summary>
     <Fact>
     Public Sub CobranzaDeCancelacionCuentaEnFacturacion()
-        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
-            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 100D,
-            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
-            .Precio_Unitario = 100D, .Importe_Total = 100D}})}
-        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Dim doc = VentaAlCredito(100D)
         Dim Cancelar = Sub(importe As Decimal)
                            Using F As New Tran_Documento_Cancelacion
                                F.IdRegistro = doc.IdTransaccion
