@@ -213,16 +213,16 @@ Partial Public Class VentaRapidaRetailEC
             End If
             Dim total_icbper As Decimal = 0
             ' Rows with a null ICBPER value are skipped. An empty table gives 0.
-            total_icbper = Tabla.AsEnumerable().Where(Function(row) Not IsDBNull(row("pos_sustentodscto_icbper"))).Sum(Function(row) row.Field(Of Decimal)("pos_sustentodscto_icbper"))
+            total_icbper = Tabla.AsEnumerable().Where(Function(row) Not IsDBNull(row("importe_icbper"))).Sum(Function(row) row.Field(Of Decimal)("importe_icbper"))
             BE.IMPORTE_ICBPER = total_icbper
 
 
             ' This replaces the non-taxable amounts set in both branches above, including the
-            ' zeros on the layaway path. A null pos_flag_inafecto never matches "S". Matching
+            ' zeros on the layaway path. A null flag_inafecto never matches "S". Matching
             ' rows need a non-null importe_total, because Field(Of Decimal) cannot read
             ' DBNull.
             Dim total_inafecto As Decimal = 0
-            total_inafecto = Tabla.AsEnumerable().Where(Function(row) row.Field(Of String)("pos_flag_inafecto") = "S").Sum(Function(row) row.Field(Of Decimal)("importe_total"))
+            total_inafecto = Tabla.AsEnumerable().Where(Function(row) row.Field(Of String)("flag_inafecto") = "S").Sum(Function(row) row.Field(Of Decimal)("importe_total"))
             BE.Importe_InAfecto = total_inafecto
             BE.Total_InAfecto = total_inafecto
 

@@ -92,7 +92,8 @@ Public Class PantallasPuntoVentaTests
     End Sub
 
     ''' <summary>A promotion limited to a season (Motor de Promociones: Temporadas) prices a line of a product of that season in the Ecuador
-    ''' quick sale: the point of sale finds the promotion's seasons by IDMOTOR among those of the promotions in force.</summary>
+    ''' quick sale: the point of sale finds the promotion's seasons by IDMOTOR among those of the promotions in force; charged (Cobrar, an
+    ''' electronic ticket paid in cash), the sale saves the line with its promotion.</summary>
     <Fact>
     Public Sub Venta_rapida_EC_descuenta_la_linea_con_la_promocion_de_su_temporada()
         Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL
@@ -100,6 +101,7 @@ Public Class PantallasPuntoVentaTests
         Dim temporada = CInt(Ejecutar("SELECT MIN(i.iditem) FROM caracteristica c JOIN caracteristica_item i ON i.idcaracteristica = c.idcaracteristica WHERE c.identificador = 'TEMPORADAS'"))
         Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_categoria, codigo_linea, precio, codigo_estado) VALUES (@c, 'PRODUCTO DE TEMPORADA', '01', 1, 1, 50, '01')", "@c", producto)
         Ejecutar("INSERT INTO producto_caracteristica (codigo_producto, idcaracteristica, iditem) SELECT @c, idcaracteristica, iditem FROM caracteristica_item WHERE iditem = @t", "@c", producto, "@t", temporada)
+        Ejecutar("INSERT INTO almacen_saldo (idalmacen, codigo_producto, saldo) VALUES (1, @c, 5)", "@c", producto)
         Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = "TEMPORADA PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01",
             .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1), .PORC_DESCUENTO_MINIMO = 20}
         Dim Parametros = BL.TraerParametros(0)
@@ -115,16 +117,38 @@ Public Class PantallasPuntoVentaTests
         Try
             Using principal As New Principal
                 principal.Show()
-                Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetailEC"))
+                Dim pantalla As VentaRapidaRetailEC = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetailEC"))
                 Dim antes = Errores()
                 Ctl(pantalla, "busGeneral").Codigo = producto
                 Assert.Empty(Errores().Except(antes))
                 Dim linea = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & producto & "'").Single()
                 Assert.Equal(BE.IDMOTOR, CInt(linea("idmotor")))
                 Assert.Equal(20D, CDec(linea("porc_descuento")))
+                Dim pagado = False
+                ' The document is an electronic ticket and the payment cash; a message box of an exception is closed, so the test fails rather than waits.
+                Dim pagar As EventHandler = Sub(s, e)
+                                                For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                                    f.Close()
+                                                Next
+                                                Dim documento = Application.OpenForms.OfType(Of FacturaBoletaDocManual)().FirstOrDefault(Function(f) f.Visible)
+                                                If documento IsNot Nothing Then documento.Aceptar("068") : Return
+                                                Dim pago = Application.OpenForms.OfType(Of VentaRapidaRetailFormaPago)().FirstOrDefault(Function(f) f.Visible)
+                                                If pago Is Nothing OrElse pagado Then Return
+                                                pagado = True
+                                                pago.EfectivoSoles_Actualizar(40)
+                                                pago.Validar_Panel_Cobranza()
+                                                pago.Imprimir()
+                                            End Sub
+                Ctl(pantalla, "btnVendedor").Checked = True
+                Ctl(pantalla, "busGeneral").Codigo = "1"
+                AddHandler Application.Idle, pagar
+                pantalla.Cobrar()
+                RemoveHandler Application.Idle, pagar
             End Using
+            Assert.Equal(BE.IDMOTOR, CInt(Ejecutar("SELECT idmotor FROM detalle_documento WHERE codigo_producto = @c AND importe_total = 40", "@c", producto)))
         Finally
             BL.Eliminar(BE.IDMOTOR)
+            Ejecutar("DELETE FROM almacen_saldo WHERE codigo_producto = @c", "@c", producto)
             Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", "@c", producto)
             Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", producto)
         End Try
