@@ -10,6 +10,16 @@ Public Class PantallasFinanzasTests
         Entorno.Iniciar()
     End Sub
 
+    ''' <summary>A credit invoice (30 days) of one line for the amount, as Reg. Doc. Ventas saves it.</summary>
+    Private Shared Function VentaAlCredito(importe As Decimal) As Documento_Transaccion_BE
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
+            .Precio_Unitario = importe, .Importe_Total = importe}})}
+        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Return doc
+    End Function
+
     ''' <summary>Compensación (293), No Registrado: a Haber line comes back negative, so it cancels a Debe line of the same amount.</summary>
     <Fact>
     Public Sub LineaAlHaberDeCompensacionVuelveNegativa()
@@ -77,11 +87,7 @@ Public Class PantallasFinanzasTests
     ''' <summary>Contabilizar Ventas Crédito (319): a collection of Ver Cancelación (298) is posted with its cash on the debit, and the list shows its voucher.</summary>
     <Fact>
     Public Sub CobranzaDeCreditoSeContabilizaConSuDebe()
-        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
-            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 59D,
-            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
-            .Precio_Unitario = 59D, .Importe_Total = 59D}})}
-        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Dim doc = VentaAlCredito(59D)
         ' What Tran_Documento_Cancelacion.Grabar records.
         Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
             .idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_forma_pagoventa = "001", .codigo_moneda = "01", .tipo_cambio = 3.75D, .importe = 12.5D,
@@ -95,6 +101,36 @@ Public Class PantallasFinanzasTests
         Dim id = Ejecutar("SELECT idvoucher_cobranza FROM movimiento_documento WHERE idtransaccion = @t", "@t", doc.IdTransaccion)
         Assert.Equal("1011 D 12.50, 1212 H 12.50", Ejecutar("SELECT string_agg(cuenta || ' ' || dh || ' ' || importe_soles, ', ' ORDER BY dh) FROM voucher_detalle WHERE idvoucher = @v", "@v", id))
         Assert.StartsWith("IN-", CStr(Documento_Transaccion_BL.Listar_Todos_Cabecera_Credito(Today, Today, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("comprobante_cobranza")))
+    End Sub
+
+    ''' <summary>A collection of Ver Cancelación (298) counts in Facturación (299): its list and screen offer what is left, a later collection there
+    ''' keeps it, and the rest collected in 298 cancels the document (12), which leaves the list.</summary>
+    <Fact>
+    Public Sub CobranzaDeCancelacionCuentaEnFacturacion()
+        Dim doc = VentaAlCredito(100D)
+        Dim Cancelar = Sub(importe As Decimal)
+                           Using F As New Tran_Documento_Cancelacion
+                               F.IdRegistro = doc.IdTransaccion
+                               F.Show()
+                               Ctl(F, "txtImporte").EditValue = importe
+                               Ctl(F, "btnGrabar").PerformClick()
+                           End Using
+                       End Sub
+        Dim Pendiente = Function() Busqueda_Nuevo_BL.Listar("", "", 9502, False, True).Select("codigo_movimiento_caja=" & doc.IdTransaccion)
+        Cancelar(40D)
+        Dim fila = Pendiente()(0)
+        Assert.Equal(60D, CDec(fila("pendiente")))
+        Using F As New Tran_Cuentas_x_Cobrar_DetalleDoc
+            F.Codigo_Movimiento_Caja = doc.IdTransaccion : F.Pendiente = CDec(fila("pendiente"))   ' as the menu's list (Principal.Elegir) sets them
+            F.Show()
+            Assert.Equal(60D, CDec(Ctl(F, "s_recibir").Text))
+        End Using
+        Documento_Caja_BL.NuevoMovimiento(New Documento_Caja_BE With {.Codigo_Movimiento_Caja = doc.IdTransaccion, .Movimientos = New List(Of Documento_Caja_BE.MovimientoBE) From {
+            New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = "001", .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 20D, .Fecha = Today}}}, Nothing)
+        Assert.Equal(40D, CDec(Pendiente()(0)("pendiente")))
+        Cancelar(40D)
+        Assert.Empty(Pendiente())
+        Assert.Equal("12", Documento_Transaccion_BL.Obtener_Cabecera_Light(doc.IdTransaccion).Codigo_Estado)
     End Sub
 
     ''' <summary>Compra (294) from the menu: a new line starts on its calculation type and computes its tax at the month's IGV.</summary>
