@@ -13,8 +13,8 @@ Public Class TomaInventario_BL
     ''' <summary>Lines of the count (secuencia, codigo_producto, producto, cantidad, cantidad_sistema, diferencia, idzona, zona).</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal Codigo_Inventario As Object, ByVal Codigo_Almacen As Object) As DataTable
         Return Datos.Tabla("SELECT d.secuencia, d.codigo_producto, p.producto, d.cantidad, d.cantidad_sistema, d.cantidad - d.cantidad_sistema AS diferencia, d.idzona, " &
-            "z.ubicacion_zona AS zona, d.codigo_estado, d.codigo_guia_almacen FROM toma_inventario_detalle d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
-            "LEFT JOIN archivo_ubicacion_zona z ON z.idubicacion_zona = d.idzona WHERE d.codigo_inventario = @id AND d.codigo_almacen = @alm ORDER BY d.secuencia",
+            "z.zona, d.codigo_estado, d.codigo_guia_almacen FROM toma_inventario_detalle d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
+            "LEFT JOIN zona z ON z.idzona = d.idzona WHERE d.codigo_inventario = @id AND d.codigo_almacen = @alm ORDER BY d.secuencia",
             "@id", Kardex_BL.Id(Codigo_Inventario), "@alm", CStr(If(Codigo_Almacen, "")))
     End Function
 

@@ -144,4 +144,19 @@ Public Class PantallasEditoresTests
         End Try
     End Sub
 
+    ''' <summary>A count opened again shows each line's zone (the zone the count lists, saved as the line's idzona).</summary>
+    <Fact>
+    Public Sub LaTomaDeInventarioAbiertaMuestraLaZonaDeCadaLinea()
+        Dim zona = "ZONA TI " & (Now.Ticks Mod 1000000000)
+        Dim id = CInt(Ejecutar("INSERT INTO zona (zona) VALUES (@z) RETURNING idzona", "@z", zona))
+        Dim BE As New TomaInventario_BE With {.Codigo_Almacen = "1", .Fecha = Now, .Glosa = zona,
+            .Detalles = New List(Of TomaInventario_BE.DetalleBE)({New TomaInventario_BE.DetalleBE With {.Secuencia = 1, .Codigo_Producto = "1000100001", .Cantidad = 1, .IdZona = id}})}
+        TelviZo.BusinessLogic.TomaInventario_BL.Nuevo(BE)
+        Using pantalla As New InventarioEdit With {.Id_Registro = BE.Codigo_Inventario, .Codigo_Almacen = 1}
+            pantalla.Show()
+            Esperar(pantalla)
+            Assert.Equal(zona, CStr(DirectCast(DirectCast(Ctl(pantalla, "GridControl1"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Rows(0)("zona")))
+        End Using
+    End Sub
+
 End Class
