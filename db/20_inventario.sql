@@ -51,7 +51,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.kardex (
 CREATE TABLE IF NOT EXISTS mb_demo.detalle_kardex (
     idkardex int, secuencia int, codigo_producto varchar(50), codigo_unimed varchar(10), cantidad numeric(18,4) DEFAULT 0,
     precio_unitario numeric(18,6) DEFAULT 0, costo_movimiento numeric(18,6) DEFAULT 0, costo_movimientod numeric(18,6) DEFAULT 0,
-    precio_venta numeric(18,6) DEFAULT 0, importe_total numeric(18,2) DEFAULT 0, idorden int, idrequerimiento int, idsolicitud int, idpedido int,
+    precio_venta numeric(18,6) DEFAULT 0, importe_total numeric(18,2) DEFAULT 0, idorden int DEFAULT 0, idrequerimiento int DEFAULT 0, idsolicitud int, idpedido int,
     idseparacion int, idkardex_referencia int, idmaquinaria int, partida varchar(20), numero_lote varchar(50), glosa_detalle varchar(250),
     cantidad_facturada numeric(18,4) DEFAULT 0, cantidad_devuelta numeric(18,4) DEFAULT 0, saldo numeric(18,4) DEFAULT 0, codigo_estado varchar(2) DEFAULT '01',
     porc_descuento numeric(18,4) DEFAULT 0, importe_subtotal numeric(18,2) DEFAULT 0, importe_impuesto numeric(18,2) DEFAULT 0, PRIMARY KEY (idkardex, secuencia));
