@@ -168,12 +168,13 @@ Partial Public Class ClienteEdit
         End If
 
         ' Only the year parts are compared, so age is not exact: someone born in December of year
-        ' Y counts as 15 from January of Y+15. This check runs whatever chkNoCumple holds.
+        ' Y counts as 15 from January of Y+15. This check runs whatever chkNoCumple holds. Sex is asked
+        ' only of a natural person: a company, like its birthday, has none.
         If DateTime.Today.Year - deFechaNacimiento.DateTime.Year < 15 Then
             AlertControl1.Show(Me, "Error", "El cliente debe ser mayor a 14 años", "error", My.Resources.problema)
             deFechaNacimiento.Focus()
             Exit Function
-        ElseIf Me.rgSexo.EditValue = "" Then
+        ElseIf Flag_PNatural = "S" And Me.rgSexo.EditValue = "" Then
             AlertControl1.Show(Me, "Error", "Ingrese Sexo", "error", My.Resources.problema)
             rgSexo.Focus()
             Exit Function

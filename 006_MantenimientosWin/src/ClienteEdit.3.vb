@@ -66,6 +66,9 @@ Partial Public Class ClienteEdit
             BE.Sexo = rgSexo.EditValue
             BE.EMail1 = txtEmail.EditValue
             BE.Movil = IIf(IsDBNull(txtCelular.EditValue) = True, "", txtCelular.EditValue)
+            ' The phone and city are the person's too (persona.telefono, ciudad), not only its contact's.
+            BE.Telefono = txtTelefono.EditValue
+            BE.ciudad = txtCiudad.EditValue
             If deFechaNacimiento.EditValue <> Nothing Then
                 ' Cumpleanio is day then month, two digits each. For example, 5 March gives
                 ' "0503".
@@ -160,7 +163,6 @@ Partial Public Class ClienteEdit
             End If
             BE.Direccion = txtDireccion.EditValue
             BE.Telefono2 = ""
-            BE.Movil = ""
             BE.Flag_Extranjero = rgExtranjero.EditValue
             ' Codigo_Pais is nonzero only for a foreign customer who has a country chosen.
             If rgExtranjero.EditValue = "S" Then
@@ -177,7 +179,6 @@ Partial Public Class ClienteEdit
 
             BE.Referencia = ""
             BE.Pagina_WEB = ""
-            BE.EMail1 = ""
             BE.EMail2 = ""
             BE.Flag_Multiple = chProveedoresVarios.EditValue
             BE.Flag_Enviado = "N"
@@ -382,7 +383,8 @@ Salir:
             txtApePaterno.Visible = False
             txtApeMaterno.Visible = False
             txtNombre.Visible = False
-
+            ' A company has no birthday: "No desea registrar cumpleaños" is ticked ("N"), as Man_Cliente_Edit does.
+            chkNoCumple.Checked = True
         End If
     End Sub
     ''' <summary>

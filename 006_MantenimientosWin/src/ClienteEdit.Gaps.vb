@@ -47,6 +47,13 @@ Partial Public Class ClienteEdit
                 chClienteProveedor.EditValue = BE.Flag_Cliente_Proveedor
                 txtEmail.EditValue = BE.EMail1
                 txtCelular.EditValue = BE.Movil
+                txtTelefono.EditValue = BE.Telefono
+                txtCiudad.EditValue = BE.ciudad
+                ' The contact's name and fax are kept only on the contact that Grabar writes (the first).
+                If BE.Contactos IsNot Nothing AndAlso BE.Contactos.Count > 0 Then
+                    txtContacto.EditValue = BE.Contactos(0).Contacto
+                    txtFax.EditValue = BE.Contactos(0).Telefono2
+                End If
                 chkNoCumple.EditValue = BE.flag_fecha_nac
                 rgSexo.EditValue = BE.Sexo
                 deFechaNacimiento.EditValue = BE.fecha_nac

@@ -82,6 +82,53 @@ Public Class ComercialTests
     End Sub
 
     <Fact>
+    Public Sub ClienteEditGrabaTelefonoCorreoYCiudadDeUnaEmpresaSinSexoNiCumpleanosYLaEdicionLosConserva()
+        Dim ruc = "20" & CStr(New Random().Next(10000000, 99999999)), suma = 0
+        For i = 0 To 9
+            suma += {5, 4, 3, 2, 7, 6, 5, 4, 3, 2}(i) * CInt(Val(ruc(i)))
+        Next
+        ruc &= CStr((11 - suma Mod 11) Mod 10)
+        Dim fila = "SELECT p.telefono || ' ' || p.email1 || ' ' || p.ciudad || ' ' || p.flag_fecha_nac || ' ' || c.telefono2 FROM persona p " &
+                   "JOIN persona_contacto c ON c.idpersona = p.idpersona WHERE p.numero_identidad = @n"
+        Try
+            Using pantalla As New ClienteEdit With {.Id_Registro = 0}
+                pantalla.Show()
+                Ctl(pantalla, "cbTipoDoc").EditValue = "01"
+                Ctl(pantalla, "txtNroDoc").EditValue = ruc
+                For Each t In {"txtRazonSocial", "txtNombreComercial", "txtDireccion", "txtDireccionEntrega", "txtDireccion2"}
+                    Ctl(pantalla, t).EditValue = "EMPRESA HC " & ruc
+                Next
+                Ctl(pantalla, "txtTelefono").EditValue = "014445555"
+                Ctl(pantalla, "txtFax").EditValue = "014446666"
+                Ctl(pantalla, "txtEmail").EditValue = "compras@hc.example"
+                Ctl(pantalla, "txtCiudad").EditValue = "LIMA"
+                For Each n In {"", "2"}
+                    For Each c In {"cboPais:167", "cboDepartamento:1150", "cboProvincia:2501", "cboDistrito:350122"}
+                        Ctl(pantalla, c.Split(":"c)(0) & n).Codigo = c.Split(":"c)(1)
+                    Next
+                    Ctl(pantalla, "cbZona" & n).EditValue = 2
+                Next
+                Ctl(pantalla, "cboAgencia2").Codigo = "1"
+                Ctl(pantalla, "xtabPrincipal").SelectedTabPage = Ctl(pantalla, "XtraTabPage1")
+                Ctl(pantalla, "btnAgregar").PerformClick()
+                pantalla.Grabar()
+            End Using
+            Assert.Equal("014445555 compras@hc.example LIMA N 014446666", Ejecutar(fila, "@n", ruc))
+            Using pantalla As New ClienteEdit With {.Id_Registro = CInt(Ejecutar("SELECT idpersona FROM persona WHERE numero_identidad = @n", "@n", ruc))}
+                pantalla.Show()
+                Assert.Equal("LIMA", Ctl(pantalla, "txtCiudad").EditValue)
+                pantalla.Grabar()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+            Assert.Equal("014445555 compras@hc.example LIMA N 014446666", Ejecutar(fila, "@n", ruc))
+        Finally
+            For Each t In {"persona_tipo", "persona_contacto", "persona_canal", "persona_vendedor", "persona_local", "persona"}
+                Ejecutar("DELETE FROM " & t & " WHERE idpersona IN (SELECT idpersona FROM persona WHERE numero_identidad = @n)", "@n", ruc)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PedidosListaElPedidoMayoristaGrabadoConElTipoDeLaPantalla()
         Dim tipo = CInt(New Pedidos_BL().listarTodosTipo().Select("tipo = 'MAYORISTA'")(0)("idpedido_tipo"))
         Dim BE As New Pedidos_BE With {.IDPERSONA = 3, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IDPEDIDO_TIPO = tipo, .IMPORTE_TOTAL = 118,
