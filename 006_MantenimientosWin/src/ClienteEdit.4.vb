@@ -141,6 +141,8 @@ Partial Public Class ClienteEdit
     Private Sub cmdPerNatural_Click(sender As Object, e As EventArgs) Handles cmdPerNatural.Click
         Flag_PNatural = "S"
         Cargar_Tipo_Persona()
+        ' A person chosen here is asked for the birthday again (a company's Cargar_Tipo_Persona ticked it off).
+        chkNoCumple.Checked = False
         cmdPerNatural.BackColor = Color.LightYellow
         cmdPerJuridica.ResetBackColor()
         btnPerJuridica.Checked = False

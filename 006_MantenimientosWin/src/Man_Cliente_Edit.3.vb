@@ -110,8 +110,8 @@ Partial Public Class Man_Cliente_Edit
                 Exit Sub
             End If
 
-            ' Sex is required for every customer, including companies.
-            If rgSexo.EditValue = "" Then
+            ' Sex is required of a natural person; a company, like its birthday, has none.
+            If Flag_PNatural = "S" And rgSexo.EditValue = "" Then
                 AlertControl1.Show(Me, "Error", "Ingrese Sexo", "error", My.Resources.problema)
                 rgSexo.Focus()
                 Exit Sub
@@ -151,6 +151,9 @@ Partial Public Class Man_Cliente_Edit
             BE.EMail1 = txtEmail.EditValue
             ' IIf evaluates both branches. A DBNull mobile value becomes an empty string.
             BE.Movil = IIf(IsDBNull(txtCelular.EditValue), "", txtCelular.EditValue)
+            ' The phone and city are the person's too (persona.telefono, ciudad), not only its contact's.
+            BE.Telefono = txtTelefono.EditValue
+            BE.ciudad = txtCiudad.EditValue
             'Campos del contacto
             Dim Contacto As New Persona_BE.ContactoBE
             Dim ListaContactos As New List(Of Persona_BE.ContactoBE)

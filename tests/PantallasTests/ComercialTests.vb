@@ -83,11 +83,7 @@ Public Class ComercialTests
 
     <Fact>
     Public Sub ClienteEditGrabaTelefonoCorreoYCiudadDeUnaEmpresaSinSexoNiCumpleanosYLaEdicionLosConserva()
-        Dim ruc = "20" & CStr(New Random().Next(10000000, 99999999)), suma = 0
-        For i = 0 To 9
-            suma += {5, 4, 3, 2, 7, 6, 5, 4, 3, 2}(i) * CInt(Val(ruc(i)))
-        Next
-        ruc &= CStr((11 - suma Mod 11) Mod 10)
+        Dim ruc = RucNuevo()
         Dim fila = "SELECT p.telefono || ' ' || p.email1 || ' ' || p.ciudad || ' ' || p.flag_fecha_nac || ' ' || c.telefono2 FROM persona p " &
                    "JOIN persona_contacto c ON c.idpersona = p.idpersona WHERE p.numero_identidad = @n"
         Try
@@ -122,10 +118,46 @@ Public Class ComercialTests
             End Using
             Assert.Equal("014445555 compras@hc.example LIMA N 014446666", Ejecutar(fila, "@n", ruc))
         Finally
-            For Each t In {"persona_tipo", "persona_contacto", "persona_canal", "persona_vendedor", "persona_local", "persona"}
-                Ejecutar("DELETE FROM " & t & " WHERE idpersona IN (SELECT idpersona FROM persona WHERE numero_identidad = @n)", "@n", ruc)
-            Next
+            BorrarCliente(ruc)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub ManClienteEditGrabaTelefonoYCiudadDeUnaEmpresaSinPedirleSexo()
+        Dim ruc = RucNuevo()
+        Try
+            Using pantalla As New Man_Cliente_Edit With {.Id_Registro = 0}
+                pantalla.Show()
+                Ctl(pantalla, "btnPerJuridica").Checked = True
+                Ctl(pantalla, "cbTipoDoc").EditValue = "01"
+                Ctl(pantalla, "txtNroDoc").EditValue = ruc
+                Ctl(pantalla, "txtRazonSocial").EditValue = "EMPRESA HC " & ruc
+                Ctl(pantalla, "txtDireccion").EditValue = "AV. HC 1"
+                Ctl(pantalla, "txtTelefono").EditValue = "014445555"
+                Ctl(pantalla, "txtEmail").EditValue = "compras@hc.example"
+                Ctl(pantalla, "txtCiudad").EditValue = "LIMA"
+                Ctl(pantalla, "busDistrito").Codigo = "150122"
+                pantalla.Grabar()
+            End Using
+            Assert.Equal("014445555 LIMA", Ejecutar("SELECT telefono || ' ' || ciudad FROM persona WHERE numero_identidad = @n", "@n", ruc))
+        Finally
+            BorrarCliente(ruc)
+        End Try
+    End Sub
+
+    ''' <summary>A well-formed company RUC (prefix 20, check digit as Persona_BL.Verifica_RUC computes it) that no customer has.</summary>
+    Private Shared Function RucNuevo() As String
+        Dim ruc = "20" & CStr(New Random().Next(10000000, 99999999)), suma = 0
+        For i = 0 To 9
+            suma += {5, 4, 3, 2, 7, 6, 5, 4, 3, 2}(i) * CInt(Val(ruc(i)))
+        Next
+        Return ruc & CStr((11 - suma Mod 11) Mod 10)
+    End Function
+
+    Private Shared Sub BorrarCliente(ruc As String)
+        For Each t In {"persona_tipo", "persona_contacto", "persona_canal", "persona_vendedor", "persona_local", "persona"}
+            Ejecutar("DELETE FROM " & t & " WHERE idpersona IN (SELECT idpersona FROM persona WHERE numero_identidad = @n)", "@n", ruc)
+        Next
     End Sub
 
     <Fact>
