@@ -758,8 +758,8 @@ Partial Public Class VentaRapidaRetailEC
 
                 If ConfigurationManager.AppSettings("IsMatricial").Equals("1") Then
                     ' Only the dot-matrix layout prints the summary value, read for this
-                    ' transaction through the central connection.
-                    archivo.WriteLine("V.RESUMEN :" + printer.getValorResumen(DirectCast(BE, Venta).Idtransaccion, General.Conexion("CENTRAL")))
+                    ' transaction through the program's connection, as the Peruvian quick sale reads it.
+                    archivo.WriteLine("V.RESUMEN :" + printer.getValorResumen(DirectCast(BE, Venta).Idtransaccion, General.Conexion))
                     archivo.WriteLine(StrDup(Cortedescripcion, " "))
 
                 End If
@@ -805,7 +805,7 @@ Partial Public Class VentaRapidaRetailEC
                         imagen_doc = Image.FromFile(Urlbitmap)
                         LiberarMemoria.Liberar()
                     Else
-                        printer.getSetImage(DirectCast(BE, Venta).Idtransaccion, Urlbitmap, General.Conexion("ASINCRONO"))
+                        printer.getSetImage(DirectCast(BE, Venta).Idtransaccion, Urlbitmap, General.Conexion)
                         LiberarMemoria.Liberar()
                     End If
                 End If

@@ -93,7 +93,7 @@ Public Class PantallasPuntoVentaTests
 
     ''' <summary>A promotion limited to a season (Motor de Promociones: Temporadas) prices a line of a product of that season in the Ecuador
     ''' quick sale: the point of sale finds the promotion's seasons by IDMOTOR among those of the promotions in force; charged (Cobrar, an
-    ''' electronic ticket paid in cash), the sale saves the line with its promotion.</summary>
+    ''' electronic ticket paid in cash), the sale saves the line with its promotion and prints its ticket with no error.</summary>
     <Fact>
     Public Sub Venta_rapida_EC_descuenta_la_linea_con_la_promocion_de_su_temporada()
         Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL
@@ -144,6 +144,7 @@ Public Class PantallasPuntoVentaTests
                 AddHandler Application.Idle, pagar
                 pantalla.Cobrar()
                 RemoveHandler Application.Idle, pagar
+                Assert.Empty(Errores().Except(antes))
             End Using
             Assert.Equal(BE.IDMOTOR, CInt(Ejecutar("SELECT idmotor FROM detalle_documento WHERE codigo_producto = @c AND importe_total = 40", "@c", producto)))
         Finally
