@@ -3,13 +3,14 @@
 # company's certificate with which SPM signs the electronic tickets (a self-signed stand-in, made once), and in each
 # folder given (where the program or a test assembly runs) the settings files C:\Torberio-Data\Conx.ini (this
 # machine's server) and Update.ini (the export folder RUTA, with its ZIP folder): Mono tests such a name as written
-# and opens it below the folder C:/Torberio-Data, so both are made.
+# and opens it below the folder C:/Torberio-Data, so both are made; and the folder C:/Torberio-ERP/TRF where the
+# replenishment import writes its templates (a folder made as C:\Torberio-ERP\TRF is one name under Mono).
 set -eu
 cd "$(dirname "$0")"
 grep -o '/var/lib/telvizo/[^"]*' 006_MantenimientosWin/src/App.config | sort -u | xargs mkdir -p
 mkdir -p "$(sed -n 's/^RUTA=//p' 006_MantenimientosWin/src/Torberio-Data/Update.ini)/ZIP"
 bash stubs/Certificado/crear.sh >/dev/null
 for d in "$@"; do
-  mkdir -p "$d/C:/Torberio-Data"
+  mkdir -p "$d/C:/Torberio-Data" "$d/C:/Torberio-ERP/TRF"
   for f in 006_MantenimientosWin/src/Torberio-Data/*.ini; do cp "$f" "$d/C:/Torberio-Data/"; cp "$f" "$d/C:\\Torberio-Data\\${f##*/}"; done
 done

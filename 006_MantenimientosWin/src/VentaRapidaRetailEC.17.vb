@@ -631,7 +631,7 @@ Partial Public Class VentaRapidaRetailEC
             ' A barcode failure only raises an alert, so the file is still closed and optionally
             ' printed. auxnrodoc carries the same number shown in the header.
             Try
-                Ticket.PrintCodigoBarra(auxnrodoc, General.Conexion("CENTRAL"))
+                Ticket.PrintCodigoBarra(auxnrodoc, General.Conexion)
             Catch ex As Exception
                 AlertControl1.Show(Me, "Error", ex.Message)
             End Try

@@ -129,7 +129,7 @@ Partial Public Class VentaRapidaRetailEC
             End If
             File.WriteAllText(myTempFile, plantillaActiva.Archivo)
             rpt.LoadLayout(myTempFile)
-            rpt.SqlConnection1.ConnectionString = General.Conexion("CENTRAL")
+            rpt.SqlConnection1.ConnectionString = General.Conexion
 
             rpt.DataSource = D
 
@@ -200,7 +200,7 @@ Partial Public Class VentaRapidaRetailEC
 
         File.WriteAllText(Temp, TBSeries.Rows(0).Item("archivo"))
         rpt.LoadLayout(Temp)
-        rpt.SqlConnection1.ConnectionString = General.Conexion("CENTRAL")
+        rpt.SqlConnection1.ConnectionString = General.Conexion
 
         rpt.DataSource = DS
         rpt.ShowPreview()

@@ -390,7 +390,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             Rp1.LoadLayout(templateFile)
 
             ' Set after LoadLayout so the connection stored in the layout does not replace it.
-            Rp1.SqlConnection1.ConnectionString = Conexion("CENTRAL")
+            Rp1.SqlConnection1.ConnectionString = Conexion
             Rp1.DataSource = Ds
 
             Rp1.ShowPreview()

@@ -624,9 +624,9 @@ Partial Public Class VentaRapidaRetailEditLocal
                 arch.WriteLine(Centrar_Impresion(ConfigurationManager.AppSettings("URLSunat"), longitud))
                 arch.WriteLine(StrDup(longitud, " "))
                 If ConfigurationManager.AppSettings("IsMatricial").Equals("1") Then
-                    ' V.RESUMEN is fetched through the CENTRAL connection, and only for
+                    ' V.RESUMEN is fetched through the program's connection, and only for
                     ' dot-matrix.
-                    arch.WriteLine("V.RESUMEN :" + im.getValorResumen(BE.Idtransaccion, Conexion("CENTRAL")))
+                    arch.WriteLine("V.RESUMEN :" + im.getValorResumen(BE.Idtransaccion, Conexion))
                     arch.WriteLine(StrDup(longitud, " "))
                 End If
 
@@ -662,7 +662,7 @@ Partial Public Class VentaRapidaRetailEditLocal
                         imagenTicket = System.Drawing.Image.FromFile(rutaTemporal)
                     Else
                         ''No La Encuentra
-                        im.getSetImage(BE.Idtransaccion, rutaTemporal, Conexion("ASINCRONO"))
+                        im.getSetImage(BE.Idtransaccion, rutaTemporal, Conexion)
 
                     End If
                 End If
