@@ -261,10 +261,11 @@ Public Class Documento_Transaccion_BL
     End Function
 
     Public Shared Function EliminaMovimiento(ByVal IdTransaccion As Object, ByVal Movimiento As Object) As Boolean
+        Dim id = CInt(Val(If(IdTransaccion, 0)))
         Using l As New Datos.Lote()
             Dim n = l.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idtransaccion = @id AND movimiento = @m",
-                               "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0))))
-            Documento_Caja_BL.Saldar(l, CInt(Val(If(IdTransaccion, 0))))
+                               "@id", id, "@m", CInt(Val(If(Movimiento, 0))))
+            Documento_Caja_BL.Saldar(l, id)
             l.Confirmar()
             Return n > 0
         End Using
