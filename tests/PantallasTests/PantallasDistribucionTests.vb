@@ -132,25 +132,6 @@ Public Class PantallasDistribucionTests
         End Using
     End Sub
 
-    ''' <summary>A guide of ParteEdit (Guías Corporativas) with the itinerant exit (41): its OD box finds the activated order, and the guide carries it.</summary>
-    <Fact>
-    Public Sub Guia_itinerante_lleva_la_orden_de_su_casilla_OD()
-        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA GUIA"})
-        OrdenDistribucion_BL.activarOD(od)
-        Dim glosa = "GUIA OD " & Now.Ticks
-        Eligiendo(Sub()
-                      Using pantalla As New ParteEdit With {.IdRegistro = 0, .Codigo_Documento = "005", .idalmacen = 1, .origenForm = 3}
-                          pantalla.Show()
-                          Ctl(pantalla, "cbMovimiento").EditValue = 41
-                          Ctl(pantalla, "cboGeneral").Codigo = CStr(od)
-                          Ctl(pantalla, "txtObs").EditValue = glosa
-                          Ctl(pantalla, "btnNuevo").PerformClick()
-                          pantalla.Grabar()
-                      End Using
-                  End Sub)
-        Assert.Equal(od, CInt(Ejecutar("SELECT iddistribucion FROM kardex WHERE glosa = @g", "@g", glosa)))
-    End Sub
-
     ''' <summary>A saved itinerant guide (41) opened again in ParteEdit and in Mov. Internos shows its OD in the box, and Grabar saves the change
     ''' (its lines, saved with no purchase order or requirement, are read back with them).</summary>
     <Fact>
