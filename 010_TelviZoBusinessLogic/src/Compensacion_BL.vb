@@ -25,10 +25,15 @@ Public Class Compensacion_BL
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "MODIFICACION")
             Dim n = l.Ejecutar("UPDATE compensacion SET " & String.Join(", ", Array.ConvertAll(Campos.Split(","c), Function(c) c.Trim() & " = @" & c.Trim())) &
                                ", idauditoria = @IdAuditoria WHERE idcompensacion = @IdCompensacion", Datos.DeBE(BE))
+            ' The documents it no longer compensates are settled again without its collection.
+            Dim antes = l.Tabla("SELECT DISTINCT idtransaccion FROM movimiento_documento WHERE idcompensacion = @id", "@id", BE.IdCompensacion)
             For Each t In {"compensacion_detalle", "movimiento_provision", "movimiento_documento"}
                 l.Ejecutar("DELETE FROM " & t & " WHERE idcompensacion = @id", "@id", BE.IdCompensacion)
             Next
             Grabar(l, BE, BE_Prov_Mov, BE_Vou, BE_Doc_Mov)
+            For Each r As DataRow In antes.Rows
+                Documento_Caja_BL.Saldar(l, CInt(r(0)))
+            Next
             l.Confirmar()
             Return n > 0
         End Using
@@ -53,6 +58,7 @@ Public Class Compensacion_BL
                            "flag_contabilizado, codigo_estado) SELECT @id, COALESCE(MAX(movimiento), 0) + 1, @fecha, @codigo_moneda, @importe, @importe_mn, @importe_me, @tipo_cambio, " &
                            "@glosa, @comp, 'N', '01' FROM movimiento_documento WHERE idtransaccion = @id",
                            Datos.DeBE(m, "@id", m.idtransaccion, "@comp", BE.IdCompensacion, "@glosa", If(m.glosa, "COMPENSACION " & BE.IdCompensacion)))
+                Documento_Caja_BL.Saldar(l, m.idtransaccion)
             Next
         End If
         Dim idv = 0

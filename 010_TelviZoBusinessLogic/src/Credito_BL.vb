@@ -32,6 +32,10 @@ Public Class Credito_BL
             Detalles(l, BECred)
             Asiento(l, BECred, BE_Vou)
             If BE_Doc_Mov IsNot Nothing Then l.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idfinanciamiento = @id", "@id", BECred.IdCredito)
+            ' The invoices it cancelled are settled again without it (registraMovimientos settles those it still cancels).
+            For Each r As DataRow In l.Tabla("SELECT DISTINCT idtransaccion FROM movimiento_documento WHERE idfinanciamiento = @id", "@id", BECred.IdCredito).Rows
+                Documento_Caja_BL.Saldar(l, CInt(r(0)))
+            Next
             l.Confirmar()
         End Using
         Documentos(BECred, BE_Doc, BE_Doc_Mov)

@@ -222,6 +222,8 @@ Public Class Documento_Transaccion_BL
                 m.idtransaccion = BE.IdTransaccion
                 GrabarMovimiento(l, m)
             Next
+            ' A sale collected when it is made (its payment forms, a paid web order) is settled as its later collections settle it.
+            If movs.Count > 0 Then Documento_Caja_BL.Saldar(l, BE.IdTransaccion)
         End If
     End Sub
 
@@ -238,10 +240,10 @@ Public Class Documento_Transaccion_BL
 
     Private Shared Sub GrabarMovimiento(ByVal l As Datos.Lote, ByVal m As Documento_Transaccion_BE.MovimientoBE)
         l.Ejecutar("INSERT INTO movimiento_documento (idtransaccion, movimiento, fecha, fecha_cobranza, codigo_forma_pagoventa, codigo_moneda, importe, importe_mn, importe_me, " &
-            "tipo_cambio, importe_retenido, codigo_banco, cuenta_banco, numero_cheque, banco_cheque, glosa, documento_referencia, iddistribucion, idliquidacion, idfinanciamiento, flag_contabilizado, codigo_estado, idauditoria) " &
+            "tipo_cambio, importe_retenido, codigo_banco, cuenta_banco, numero_cheque, banco_cheque, glosa, documento_referencia, iddistribucion, idliquidacion, idfinanciamiento, flag_contabilizado, flag_retencion, codigo_estado, idauditoria) " &
             "SELECT @id, COALESCE(MAX(movimiento), 0) + 1, COALESCE(@fecha, CURRENT_TIMESTAMP), COALESCE(CAST(@fc AS timestamp), @fecha, CURRENT_TIMESTAMP), @codigo_forma_pagoventa, " &
             "@codigo_moneda, @importe, COALESCE(NULLIF(@importe_mn, 0), @importe), COALESCE(NULLIF(@importe_me, 0), @importe), @tipo_cambio, @importe_retenido, @codigo_banco, @cuenta_banco, @numero_cheque, @banco_cheque, @glosa, @documento_referencia, @iddistribucion, " &
-            "@idliquidacion, @idfinanciamiento, 'N', COALESCE(@codigo_estado, '01'), @idauditoria FROM movimiento_documento WHERE idtransaccion = @id",
+            "@idliquidacion, @idfinanciamiento, 'N', COALESCE(@flag_retencion, 'N'), COALESCE(@codigo_estado, '01'), @idauditoria FROM movimiento_documento WHERE idtransaccion = @id",
             Datos.DeBE(m, "@id", m.idtransaccion, "@fc", If(IsDate(m.fecha_cobranza), CDate(m.fecha_cobranza), Nothing)))
     End Sub
 
@@ -455,6 +457,7 @@ Public Class Documento_Transaccion_BL
             For Each m In If(Lista, New List(Of Documento_Transaccion_BE.MovimientoBE))
                 If m.idtransaccion = 0 Then m.idtransaccion = BE.Idtransaccion
                 GrabarMovimiento(l, m)
+                Documento_Caja_BL.Saldar(l, m.idtransaccion)
             Next
             BE.Idretencion = l.Insertar("INSERT INTO retencion (idtransaccion, idmovimiento, numero_establecimiento, punto_emision, numero_documento, rubro, autorizacion, porcentaje, importe, " &
                 "importe_documento) VALUES (@Idtransaccion, @Idmovimiento, @Numero_establecimiento, @Punto_emision, @Numero_documento, @Rubro, @Autorizacion, @Porcentaje, @Importe, @Importe_documento)",
@@ -466,7 +469,7 @@ Public Class Documento_Transaccion_BL
 
     Public Shared Function actualizaRetencionEcuador(ByVal BE As Retencion_BE, ByVal Lista As List(Of Documento_Transaccion_BE.MovimientoBE)) As Boolean
         Datos.Ejecutar("DELETE FROM retencion WHERE idtransaccion = @Idtransaccion", Datos.DeBE(BE))
-        Datos.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idtransaccion = @Idtransaccion AND importe_retenido <> 0", Datos.DeBE(BE))
+        Datos.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idtransaccion = @Idtransaccion AND flag_retencion = 'S'", Datos.DeBE(BE))
         Return guardaRetencionEcuador(BE, Lista)
     End Function
 

@@ -133,6 +133,74 @@ Public Class PantallasFinanzasTests
         Assert.Equal("12", Documento_Transaccion_BL.Obtener_Cabecera_Light(doc.IdTransaccion).Codigo_Estado)
     End Sub
 
+    ''' <summary>What Facturación (299) offers to collect of the document (its menu's list, 9502); Nothing when it is not offered.</summary>
+    Private Shared Function PorCobrar(doc As Documento_Transaccion_BE) As Decimal?
+        Dim filas = Busqueda_Nuevo_BL.Listar("", "", 9502, False, True).Select("codigo_movimiento_caja=" & doc.IdTransaccion)
+        Return If(filas.Length = 0, CType(Nothing, Decimal?), CDec(filas(0)("pendiente")))
+    End Function
+
+    ''' <summary>Compensación (293): an invoice compensated in full is no longer offered in Facturación (299); the compensation saved again
+    ''' without it offers it again.</summary>
+    <Fact>
+    Public Sub CompensacionSaldaElDocumentoEnFacturacion()
+        Dim doc = VentaAlCredito(70D)
+        Dim BE As New Compensacion_BE With {.Fecha = Today, .Glosa = "COMPENSACION VENTA", .Importe = 70D, .Tipo_Cambio = 3.75D, .IdPersona = 3, .Tipo_Persona = 1,
+            .Codigo_Moneda = "01", .Por_Pagar = "N", .Por_Cobrar = "S", .Detalles = New List(Of Compensacion_BE.DetalleBE)}
+        ' What Tran_Compensacion_Edit.Grabar_Movimiento_Documento gives for the document's line.
+        Dim cobro As New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = doc.IdTransaccion,
+            .fecha = Today, .codigo_moneda = "01", .importe = 70D, .importe_mn = 70D, .importe_me = 18.67D, .tipo_cambio = 3.75D}}
+        BE.IdCompensacion = Compensacion_BL.Nuevo(BE, New List(Of Provision_BE.MovimientoBE), Nothing, cobro)
+        Assert.Null(PorCobrar(doc))
+        Compensacion_BL.Actualiza(BE, New List(Of Provision_BE.MovimientoBE), Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE))
+        Assert.Equal(70D, PorCobrar(doc).Value)
+    End Sub
+
+    ''' <summary>Letras x Cobrar (307): an invoice the credit no longer cancels, once the credit is saved again, is offered in Facturación (299).</summary>
+    <Fact>
+    Public Sub CreditoEditadoDevuelveElDocumentoQueYaNoCancela()
+        Dim doc = VentaAlCredito(80D)
+        Dim BE As New Credito_BE With {.Fecha = Today, .Importe = 80D, .Tipo_Cambio = 3.75D, .Glosa = "CREDITO", .Codigo_Moneda = "01", .IdPersona = 3, .Tipo_Persona = 1,
+            .Detalles = New List(Of Credito_BE.DetalleBE)}
+        BE.IdCredito = Credito_BL.Nuevo(BE, Nothing, Nothing, Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
+            .idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_moneda = "01", .importe = 80D, .importe_mn = 80D, .importe_me = 21.33D, .tipo_cambio = 3.75D}})
+        Assert.Null(PorCobrar(doc))
+        Credito_BL.Actualiza(BE, Nothing, Nothing, Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE))
+        Assert.Equal(80D, PorCobrar(doc).Value)
+    End Sub
+
+    ''' <summary>An Ecuador retention counts once, in the receivables (298) and in Facturación (299), also when it is corrected.</summary>
+    <Fact>
+    Public Sub RetencionCorregidaCuentaUnaVez()
+        Dim doc = VentaAlCredito(90D)
+        ' As Tran_Documento_Venta_Ecuador_Edit.retencion saves it: the retention and its collection.
+        Dim Retener = Sub(importe As Decimal, nueva As Boolean)
+                          Dim r As New Retencion_BE With {.Idtransaccion = doc.IdTransaccion, .Numero_establecimiento = 1, .Punto_emision = 1, .Numero_documento = 61,
+                              .Rubro = "RENTA", .Autorizacion = "1", .Porcentaje = 10, .Importe = importe}
+                          Dim m As New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {.flag_retencion = "S",
+                              .idtransaccion = doc.IdTransaccion, .codigo_banco = "", .cuenta_banco = "", .fecha = Now, .importe = importe, .importe_me = importe,
+                              .importe_mn = importe, .tipo_cambio = 1, .codigo_moneda = "01"}}
+                          If nueva Then Documento_Transaccion_BL.guardaRetencionEcuador(r, m) Else Documento_Transaccion_BL.actualizaRetencionEcuador(r, m)
+                      End Sub
+        Retener(9D, True)
+        Retener(10D, False)
+        Assert.Equal(10D, CDec(Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("importe_acuenta")))
+        Assert.Equal(80D, PorCobrar(doc).Value)
+    End Sub
+
+    ''' <summary>A sale collected when it is invoiced (its payment forms, as Reg. Doc. Ventas and Facturar Pedidos save them) is not offered
+    ''' for collection again in Facturación (299).</summary>
+    <Fact>
+    Public Sub VentaCobradaAlEmitirseNoSeOfreceACobrar()
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today,
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "001", .IdVendedor = 1, .Importe_Total = 60D,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
+            .Precio_Unitario = 60D, .Importe_Total = 60D}})}
+        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
+            .codigo_forma_pagoventa = "001", .codigo_moneda = "01", .fecha = Today, .importe = 60D, .importe_mn = 60D, .importe_me = 16D, .tipo_cambio = 3.75D}})
+        Assert.Null(PorCobrar(doc))
+        Assert.Equal("12", Documento_Transaccion_BL.Obtener_Cabecera_Light(doc.IdTransaccion).Codigo_Estado)
+    End Sub
+
     ''' <summary>Compra (294) from the menu: a new line starts on its calculation type and computes its tax at the month's IGV.</summary>
     <Fact>
     Public Sub LineaDeCompraCalculaSuImpuesto()
