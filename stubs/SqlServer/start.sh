@@ -3,7 +3,10 @@
 # 'telvizo', the schema from db/*.sql (files not loaded yet, in file-name order), and the TDS
 # server on 127.0.0.1:1433 in the background. Idempotent.
 #   start.sh          start what is not running
-#   start.sh --reset  drop the database, load every db/*.sql again and restart the stand-in
+#   start.sh --reset  drop the database, load every db/*.sql again and restart the stand-in; the electronic and
+#                     printed documents made from the old data (folders of the settings TXT, PDF, XML,
+#                     ruta_impresion_pos, ruta_impresion_fiscal_pos) are removed, as the new data numbers its
+#                     documents from 1 again
 #   start.sh --restart  rebuild and restart the stand-in, keeping the data
 # Needs the Debian packages postgresql (15) and postgresql-client; the dotnet SDK builds the server.
 # The stand-in's log (errors with the SQL that failed): /tmp/sqlserver-standin.log
@@ -40,6 +43,7 @@ stop_standin() {
 if [ "${1:-}" = "--reset" ]; then
   stop_standin
   psql_admin -c "DROP DATABASE IF EXISTS telvizo WITH (FORCE)"
+  rm -rf /var/lib/telvizo/{TXT,PDF,XML,impresion_pos,impresion_fiscal_pos}/*
 fi
 
 # Role and database
