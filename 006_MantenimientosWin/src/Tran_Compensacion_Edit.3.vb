@@ -248,6 +248,7 @@ Partial Public Class Tran_Compensacion_Edit
             aItem.Codigo_Documento = Trim(CStr(row("codigo_documento")))
             aItem.Documento = Trim(CStr(row("documento")))
             aItem.IdProvision = CInt(row("idprovision"))
+            aItem.IdTransaccion = CInt(row("idtransaccion"))
             aItem.Codigo_Moneda = CStr(row("codigo_moneda"))
             aItem.Centro_Costo = Trim(CStr(row("centro_costo")))
             aItem.DH = CStr(row("dh"))

@@ -11,9 +11,9 @@ Public Class PantallasFinanzasTests
     End Sub
 
     ''' <summary>A credit invoice (30 days) of one line for the amount, as Reg. Doc. Ventas saves it.</summary>
-    Private Shared Function VentaAlCredito(importe As Decimal) As Documento_Transaccion_BE
+    Private Shared Function VentaAlCredito(importe As Decimal, Optional persona As Integer = 3) As Documento_Transaccion_BE
         Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
-            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe,
+            .IdPersona = persona, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe,
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
             .Precio_Unitario = importe, .Importe_Total = importe}})}
         Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
@@ -153,6 +153,30 @@ Public Class PantallasFinanzasTests
         Assert.Null(PorCobrar(doc))
         Compensacion_BL.Actualiza(BE, New List(Of Provision_BE.MovimientoBE), Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE))
         Assert.Equal(70D, PorCobrar(doc).Value)
+    End Sub
+
+    ''' <summary>Compensación (293): a compensation opened again and saved keeps compensating its document, which stays settled in Facturación (299)
+    ''' however often it is saved.</summary>
+    <Fact>
+    Public Sub CompensacionReabiertaConservaSuDocumento()
+        Dim doc = VentaAlCredito(50D, 15)
+        ' Its lines as the screen saves them (Grabar_Compensacion): the document's on the Haber, positive when collecting, and its counterpart.
+        Dim Linea = Function(cuenta As String, importe As Decimal, idt As Integer) New Compensacion_BE.DetalleBE With {.Cuenta = cuenta, .IdPersona = 15, .Tipo_Persona = 1,
+            .Glosa = "", .Codigo_Documento = If(idt > 0, "001", ""), .Documento = If(idt > 0, "001-" & doc.Numero_Documento, ""), .Codigo_Moneda = "01", .Centro_Costo = "",
+            .DH = "H", .Importe = importe, .No_Registrado = If(idt > 0, "N", "S"), .Adelanto = "N", .Analitico_Contable = "", .Partida = "", .Codigo_Banco = "",
+            .Cuenta_Banco = "", .Tipo_Cambio = 3.75D, .Tipo_Cambio_Original = 3.75D, .IdTransaccion = idt}
+        Dim BE As New Compensacion_BE With {.Fecha = Today, .Glosa = "COMPENSACION REABIERTA", .Tipo_Cambio = 3.75D, .IdPersona = 15, .Tipo_Persona = 1,
+            .Codigo_Moneda = "01", .Por_Pagar = "N", .Por_Cobrar = "S", .Detalles = New List(Of Compensacion_BE.DetalleBE) From {Linea("", 50D, doc.IdTransaccion), Linea("1041", -50D, 0)}}
+        Dim id = Compensacion_BL.Nuevo(BE, New List(Of Provision_BE.MovimientoBE), Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE) From {
+            New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_moneda = "01", .importe = 50D, .importe_mn = 50D,
+            .importe_me = 13.33D, .tipo_cambio = 3.75D}})
+        For vez = 1 To 2
+            Using F As New Tran_Compensacion_Edit With {.Id_Registro = id, .Padre = New Tran_Compensacion}
+                F.Show()
+                Confirmando(AddressOf F.Grabar)
+            End Using
+        Next
+        Assert.Null(PorCobrar(doc))
     End Sub
 
     ''' <summary>Letras x Cobrar (307): an invoice the credit no longer cancels, once the credit is saved again, is offered in Facturación (299).</summary>
