@@ -3,6 +3,7 @@ using System.Collections.Generic;
 using System.Configuration;
 using System.Data.SqlClient;
 using System.Globalization;
+using System.Linq;
 using Newtonsoft.Json.Linq;
 using TelviZo.BusinessEntities;
 using TelviZo.BusinessLogic;
@@ -26,12 +27,14 @@ namespace RabbitMQ
         public void CargarDataPedidosEC(string txt)
         {
             var o = JObject.Parse(txt.Replace("&nbsp;", " "));
-            if (o["line_items"] == null)
-                throw new Exception("El mensaje no es un pedido de la tienda en línea");
+            // A message without lines is no order: the tray leaves it unprocessed (09) and reports it.
+            if (o["line_items"]?.HasValues != true)
+                throw new Exception("El mensaje no es un pedido de la tienda en línea con productos");
             var cliente = o["customer"] ?? new JObject();
             var envio = o["shipping_address"] ?? new JObject();
             decimal total = Num(o["total_price"]), impuesto = Num(o["total_tax"]);
             string documento = (string)(o["billing_address"] ?? new JObject())["company"];
+            bool incluido = (bool?)o["taxes_included"] == true;
             var be = new Pedidos_BE
             {
                 IDEMPRESA = Entero(ConfigurationManager.AppSettings["idempresa"]),
@@ -56,6 +59,8 @@ namespace RabbitMQ
                 // Paid on the web (cash); invoiced (factura) to a RUC of 11 digits, else a receipt (boleta).
                 CODIGO_FORPAG = "001",
                 CODIGO_DOCUMENTO_GENERAR = (documento ?? "").Trim().Length == 11 ? "001" : "003",
+                // Facturar Pedidos adds the IGV to the prices ("S") unless the store's prices include it ("N").
+                FLAG_PRECIO_IMPONIBLE = incluido ? "N" : "S",
                 IDALMACEN = Primero(Almacen_BL.Lista_CB_Externo(false, " a.almacen like '% on web%' AND A.IDALMACEN IN ( SELECT X1.IDALMACEN FROM M_SUCURSALES X1 WITH (NOLOCK) WHERE X1.IDTIPO_SUCURSAL = 9 ) ", 0).Select(), "idalmacen"),
                 Detalles = new List<Pedidos_BE.DetalleBE>()
             };
@@ -63,6 +68,7 @@ namespace RabbitMQ
             foreach (var l in o["line_items"] ?? new JArray())
             {
                 decimal cantidad = Num(l["quantity"]), precio = Num(l["price"]), descuento = Num(l["total_discount"]);
+                decimal igv = (l["tax_lines"] ?? new JArray()).Sum(t => Num(t["price"]));
                 be.Detalles.Add(new Pedidos_BE.DetalleBE
                 {
                     SECUENCIA = ++secuencia,
@@ -72,7 +78,12 @@ namespace RabbitMQ
                     PRECIO_UNITARIO = precio,
                     PRECIO_PUBLICO = precio,
                     DESCUENTO = descuento,
-                    IMPORTE_TOTAL = cantidad * precio - descuento,
+                    // As PedidosEdit keeps a line: the amount in the prices' terms, its IGV and the total with it;
+                    // Facturar Pedidos bills the discount through its percentage.
+                    PORCENTAJE_DESCUENTO = cantidad * precio == 0 ? 0 : descuento * 100 / (cantidad * precio),
+                    IMPORTE = cantidad * precio - descuento,
+                    IMPORTE_IMPUESTO = igv,
+                    IMPORTE_TOTAL = cantidad * precio - descuento + (incluido ? 0 : igv),
                     IDEMPRESA = be.IDEMPRESA
                 });
             }

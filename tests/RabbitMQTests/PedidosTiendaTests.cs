@@ -54,5 +54,24 @@ namespace RabbitMQTests
             Assert.ThrowsAny<Exception>(() => new CargarDataSoluFlexMQ().CargarDataPedidosEC("{\"c1\":3,\"order_number\":" + otro + ",\"fin\":1}"));
             Assert.Null(Pedido(otro, "idpedido"));
         }
+
+        [Fact]
+        public void LineaDelPedidoDeLaTiendaGuardaSuImporteIgvYDescuento()
+        {
+            string numero = (DateTime.Now.Ticks % 100000000 + 2).ToString();
+            string pedido = "{\"order_number\":" + numero + ",\"currency\":\"PEN\",\"taxes_included\":false,\"total_price\":\"112.10\",\"total_tax\":\"17.10\"," +
+                            "\"line_items\":[{\"sku\":\"1000100001\",\"quantity\":2,\"price\":\"50.00\",\"total_discount\":\"5.00\",\"tax_lines\":[{\"price\":\"17.10\",\"rate\":0.18}]}]}";
+            new CargarDataSoluFlexMQ().CargarDataPedidosEC(pedido);
+            // The line as PedidosEdit keeps it (amount, IGV, total with it); Facturar Pedidos bills 5 % off and adds the IGV ("S").
+            Assert.Equal("95.00/17.10/112.10/5.0000/S", Pedido(numero, "(SELECT d.importe || '/' || d.importe_impuesto || '/' || d.importe_total || '/' || d.porcentaje_descuento FROM pedido_detalle d WHERE d.idpedido = pedido.idpedido) || '/' || flag_precio_imponible"));
+        }
+
+        [Fact]
+        public void PedidoDeLaTiendaSinLineasNoSeCargaYQuedaEnLaBandeja()
+        {
+            string numero = (DateTime.Now.Ticks % 100000000 + 3).ToString();
+            Assert.ThrowsAny<Exception>(() => new CargarDataSoluFlexMQ().CargarDataPedidosEC("{\"order_number\":" + numero + ",\"total_price\":\"0.00\",\"line_items\":[]}"));
+            Assert.Null(Pedido(numero, "idpedido"));
+        }
     }
 }
