@@ -120,7 +120,7 @@ Partial Public Class Retenciones
                     b.Porcentaje = Fcarga.txtPorcentaje.EditValue
                     b.Importe = Fcarga.txtImporte.EditValue
 
-                    b.Idtransaccion = GridView1.GetFocusedRowCellValue("idretencion")
+                    b.Idtransaccion = GridView1.GetFocusedRowCellValue("idtransaccion")
                     b.Idmovimiento = Fcarga.Idmovimiento
                     b.Idretencion = Fcarga.Idretencion
 

@@ -92,8 +92,17 @@ Public Class Documento_Transaccion_BL
                            "@id", CInt(Val(If(IdTransaccion, 0))))
     End Function
 
+    ''' <summary>The document's collections, with the columns the collection dialog of the sales screens (CobranzaDocumento) fills in its
+    ''' payments, as the register's payments (DocumentoVenta_BL.Movimientos) have them.</summary>
     Public Shared Function Listar_Todos_Movimientos(ByVal IdTransaccion As Object) As DataTable
-        Return Datos.Tabla(Movimientos & " AND a.idtransaccion = @id ORDER BY a.movimiento", "@id", CInt(Val(If(IdTransaccion, 0))))
+        Return Datos.Tabla(Movimientos.Replace(" FROM movimiento_documento a", ", a.movimiento AS secuencia_movimiento, f.forma_pagoventa, f.abreviado, a.importe AS importe_total, " &
+            "a.idtransaccion_notacredito, a.fecha_emision_cheque, a.fecha_cobranza_cheque, CAST('' AS varchar(2)) AS codigo_moneda_cheque, CAST('' AS varchar(50)) AS nc_documento, " &
+            "CAST(NULL AS timestamp) AS nc_fecha, CAST(0 AS numeric(18,2)) AS nc_importe_total, CAST(0 AS numeric(18,2)) AS nc_saldo, CAST(0 AS numeric(18,2)) AS nc_diferencia, " &
+            "CAST('' AS varchar(50)) AS nc_origen, 0 AS codigo_movimiento_caja_ref, 0 AS codigo_transaccion_ref, CAST('N' AS varchar(1)) AS flag_nc_otro_pos, " &
+            "CAST('' AS varchar(50)) AS gift_card, CAST(NULL AS timestamp) AS gift_fecha, CAST(0 AS numeric(18,2)) AS gift_importe_total, CAST(0 AS numeric(18,2)) AS gift_saldo, " &
+            "CAST(0 AS numeric(18,2)) AS gift_diferencia, 0 AS tarjeta_cuotas, f.flag_pagocredito AS flag_credito, f.flag_gift_card, f.flag_vale, f.flag_venta_personal, " &
+            "CAST('N' AS varchar(1)) AS flag_cancelacion_auto, h.flag_pos FROM movimiento_documento a") &
+            " AND a.idtransaccion = @id ORDER BY a.movimiento", "@id", CInt(Val(If(IdTransaccion, 0))))
     End Function
 
     Public Shared Function ListaTodosMovimientosPorOD(ByVal IdDistribucion As Object) As DataTable

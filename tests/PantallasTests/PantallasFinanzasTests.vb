@@ -192,35 +192,55 @@ Public Class PantallasFinanzasTests
         Assert.Equal(80D, PorCobrar(doc).Value)
     End Sub
 
-    ''' <summary>An Ecuador retention counts once, in the receivables (298) and in Facturación (299), also when it is corrected.</summary>
+    ''' <summary>An Ecuador retention counts once, in the receivables (298) and in Facturación (299), also when it is corrected in Retenciones (308).</summary>
     <Fact>
     Public Sub RetencionCorregidaCuentaUnaVez()
         Dim doc = VentaAlCredito(90D)
         ' As Tran_Documento_Venta_Ecuador_Edit.retencion saves it: the retention and its collection.
-        Dim Retener = Sub(importe As Decimal, nueva As Boolean)
-                          Dim r As New Retencion_BE With {.Idtransaccion = doc.IdTransaccion, .Numero_establecimiento = 1, .Punto_emision = 1, .Numero_documento = 61,
-                              .Rubro = "RENTA", .Autorizacion = "1", .Porcentaje = 10, .Importe = importe}
-                          Dim m As New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {.flag_retencion = "S",
-                              .idtransaccion = doc.IdTransaccion, .codigo_banco = "", .cuenta_banco = "", .fecha = Now, .importe = importe, .importe_me = importe,
-                              .importe_mn = importe, .tipo_cambio = 1, .codigo_moneda = "01"}}
-                          If nueva Then Documento_Transaccion_BL.guardaRetencionEcuador(r, m) Else Documento_Transaccion_BL.actualizaRetencionEcuador(r, m)
-                      End Sub
-        Retener(9D, True)
-        Retener(10D, False)
+        Documento_Transaccion_BL.guardaRetencionEcuador(New Retencion_BE With {.Idtransaccion = doc.IdTransaccion, .Numero_establecimiento = 1, .Punto_emision = 1,
+            .Numero_documento = 61, .Rubro = "RENTA", .Autorizacion = "1", .Porcentaje = 10, .Importe = 9D, .Importe_documento = 90D},
+            New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {.flag_retencion = "S", .idtransaccion = doc.IdTransaccion,
+            .codigo_banco = "", .cuenta_banco = "", .fecha = Now, .importe = 9D, .importe_me = 9D, .importe_mn = 9D, .tipo_cambio = 1, .codigo_moneda = "01"}})
+        Using F As New Retenciones, t As New Timer With {.Interval = 200}
+            ' The retention's dialog: its amount corrected to 10.00, Grabar.
+            AddHandler t.Tick, Sub()
+                                   For Each d In Application.OpenForms.OfType(Of Retencion).ToList()
+                                       Ctl(d, "txtImporte").EditValue = 10D
+                                       Ctl(d, "btnGrabar").PerformClick()
+                                   Next
+                               End Sub
+            F.Show()
+            Dim trabajo = DirectCast(Ctl(F, "BackgroundWorker1"), System.ComponentModel.BackgroundWorker), limite = Now.AddSeconds(60)
+            Do While (trabajo.IsBusy OrElse Ctl(F, "GridControl1").DataSource Is Nothing) AndAlso Now < limite
+                Application.DoEvents()
+            Loop
+            Dim tb = DirectCast(Ctl(F, "GridControl1").DataSource, DataTable)
+            Ctl(F, "GridView1").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idtransaccion = " & doc.IdTransaccion)(0))
+            t.Start()
+            Ctl(F, "btnEditar").PerformClick()
+        End Using
         Assert.Equal(10D, CDec(Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("importe_acuenta")))
         Assert.Equal(80D, PorCobrar(doc).Value)
     End Sub
 
-    ''' <summary>A sale collected when it is invoiced (its payment forms, as Reg. Doc. Ventas and Facturar Pedidos save them) is not offered
-    ''' for collection again in Facturación (299).</summary>
+    ''' <summary>Reg. Doc. Ventas: a sale paid when it is issued, its cash taken in the collection dialog (CobranzaDocumento, on the payments table the
+    ''' screen gives it) and saved as the screen saves its payments (movimientoDocumento), is not offered for collection again in Facturación (299).</summary>
     <Fact>
     Public Sub VentaCobradaAlEmitirseNoSeOfreceACobrar()
         Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today,
             .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "001", .IdVendedor = 1, .Importe_Total = 60D,
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
             .Precio_Unitario = 60D, .Importe_Total = 60D}})}
-        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
-            .codigo_forma_pagoventa = "001", .codigo_moneda = "01", .fecha = Today, .importe = 60D, .importe_mn = 60D, .importe_me = 16D, .tipo_cambio = 3.75D}})
+        Dim pagos = Documento_Transaccion_BL.Listar_Todos_Movimientos(0)
+        Using F As New CobranzaDocumento With {.S_Total = 60D, .D_Total = 16D, .Tabla_FPV = pagos}
+            F.Show()
+            F.EfectivoSoles_Actualizar(60D)
+        End Using
+        Dim fila = pagos.Clone()
+        fila.ImportRow(pagos.Rows(0))
+        Dim pago As New Documento_Transaccion_BE.MovimientoBE
+        Util.llenaEntidad(pago, fila)
+        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE) From {pago})
         Assert.Null(PorCobrar(doc))
         Assert.Equal("12", Documento_Transaccion_BL.Obtener_Cabecera_Light(doc.IdTransaccion).Codigo_Estado)
     End Sub
