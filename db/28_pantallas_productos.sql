@@ -22,6 +22,13 @@ VALUES (1405, 30, 'VIGENTE', 'VIG', '01'), (1406, 2803, 'HOMBRE', 'H', '01'), (1
     (280401, 2804, 'S', 'S', '01'), (280402, 2804, 'M', 'M', '01'), (280403, 2804, 'L', 'L', '01'),
     (280501, 2805, 'ROJO', 'RJ', '01'), (280502, 2805, 'AZUL', 'AZ', '01')
 ON CONFLICT DO NOTHING;
+-- The colours of the other product editors (ProductoEdit_Exit, ProductoEdit_talraDor, ProductoTerminadoPlumasEdit,
+-- Producto_PT_Edit_fenmedex), whose colour finders are filtered on identificador 'COLORES'.
+INSERT INTO mb_demo.caracteristica (idcaracteristica, caracteristica, identificador, flag_planificacion, codigo_estado)
+VALUES (2806, 'COLORES', 'COLORES', 'N', '01') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.caracteristica_item (iditem, idcaracteristica, item, abreviado, codigo_estado)
+VALUES (280601, 2806, 'ROJO', 'RJ', '01'), (280602, 2806, 'VERDE', 'VD', '01'), (280603, 2806, 'BLANCO', 'BL', '01')
+ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.familia_categoria (idcategoria, categoria, abreviado, secuencia_categoria, flag_categoria_comercial, idsegmento_sunat)
 VALUES (3, 'TELAS', '30', 30, 'N', 1), (4, 'HILADO', '40', 40, 'N', 1)
 ON CONFLICT DO NOTHING;

@@ -280,8 +280,8 @@ Public Class ReposicionesImportar2
         End Try
         For Each item In Productos
 
-            ' Stock for this type is always read from almacen 47, whatever the row's store.
-            resultado = Almacen_BL.ConsultarStockPorAlmacenPorCodigo(47, item)
+            ' Stock for this type is read from the "999" local's almacen, the origin Procesar ships it from, whatever the row's store.
+            resultado = Almacen_BL.ConsultarStockPorAlmacenPorCodigo(Almacen_Principal_RepoLocal.IdAlmacen, item)
 
             Dim filasSku As DataRow() = DataTableTest.Select("sku='" & item & "'")
             ' Stock is handed out in row order until it runs out. With 10 in stock and rows asking

@@ -87,6 +87,35 @@ Public Class PantallasOtrasTests
         End Try
     End Sub
 
+    ''' <summary>ProductoEdit_talraDor's colour finder (identificador COLORES), opened empty, gives the colours, and the fabric saved with one
+    ''' of them ticked has a child of that colour.</summary>
+    <Fact>
+    Public Sub ProductoEditTalraDorGrabaLaTelaConUnColorDeSuBuscador()
+        Dim cod = "TD" & (DateTime.Now.Ticks Mod 100000).ToString()
+        Try
+            Using pantalla As New ProductoEdit_talraDor
+                pantalla.Show()
+                Ctl(pantalla, "cbCategoria").EditValue = 3
+                Ctl(pantalla, "cbLinea").EditValue = 1
+                Ctl(pantalla, "cbSubLinea").EditValue = 1
+                Ctl(pantalla, "cbUnidadMedida").EditValue = "01"
+                Ctl(pantalla, "cbMarca").EditValue = 1
+                Ctl(pantalla, "cboTemporada").Codigo = "8"
+                Ctl(pantalla, "txtGenerico").EditValue = cod
+                Ctl(pantalla, "txtProducto").EditValue = "TELA COLORES"
+                Ctl(pantalla, "cboCaracteristicasColorTelas").Buscar(False, "")
+                Dim colores As DataTable = Ctl(pantalla, "gcColores").DataSource
+                Ctl(pantalla, "gvColores").SetRowCellValue(Array.IndexOf(colores.Select().Select(Function(r) r("item").ToString).ToArray, "VERDE"), "ok", True)
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Assert.Equal("COLORES VERDE", Ejecutar("SELECT c.identificador || ' ' || i.item FROM producto p JOIN producto_caracteristica x ON x.codigo_producto = p.codigo_producto " &
+                         "JOIN caracteristica_item i ON i.iditem = x.iditem JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE p.codigo_padre = @c AND p.codigo_producto <> @c", "@c", cod))
+        Finally
+            Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto IN (SELECT codigo_producto FROM producto WHERE codigo_padre = @c OR codigo_producto = @c)", "@c", cod)
+            Ejecutar("DELETE FROM producto WHERE codigo_padre = @c OR codigo_producto = @c", "@c", cod)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ProductoTerminadoEditGrabaElProducto()
         Dim cod As String = Nothing
