@@ -194,22 +194,19 @@ Public Class PantallasInventarioReposicionTests
     <Fact>
     Public Sub ImportarReposicionesDeSuPlantillaGrabaLaTransferencia()
         Dim p = Producto(Today.AddDays(-1))
-        ImportarYProcesar(1, p)
-        Assert.Equal("2 1 12 10", Convert.ToString(Ejecutar("SELECT string_agg(c.idlocal || ' ' || c.idtipo || ' ' || CAST(d.cantidad AS int) || ' ' || CAST(d.cantidad_asignada AS int), ';') " &
-                                               "FROM reposicion_detalle d JOIN reposicion_cabecera c ON c.idreposicion = d.idreposicion WHERE d.codigo_producto = @p", "@p", p)))
+        Assert.Equal("2 2 1 12 10", Reposicion(1, p))
     End Sub
 
     ''' <summary>Type 3 (ALMACEN PRINCIPAL A DINAMICO) assigns the stock of the CD's warehouse it ships from: 10 of the 12 asked.</summary>
     <Fact>
     Public Sub ImportarReposicionesTipo3AsignaElStockDelAlmacenDelCD()
         Dim p = Producto(Today.AddDays(-1))
-        ImportarYProcesar(3, p)
-        Assert.Equal("1 3 12 10", Convert.ToString(Ejecutar("SELECT string_agg(c.idalmacen_origen || ' ' || c.idtipo || ' ' || CAST(d.cantidad AS int) || ' ' || CAST(d.cantidad_asignada AS int), ';') " &
-                                               "FROM reposicion_detalle d JOIN reposicion_cabecera c ON c.idreposicion = d.idreposicion WHERE d.codigo_producto = @p", "@p", p)))
+        Assert.Equal("2 1 3 12 10", Reposicion(3, p))
     End Sub
 
-    ''' <summary>The CD (999) asks 12 of p for the store 001 in the screen's template, imported and processed as a transfer of the type given.</summary>
-    Private Shared Sub ImportarYProcesar(tipo As Integer, p As String)
+    ''' <summary>The CD (999) asks 12 of p for the store 001 in the screen's template, imported and processed as a transfer of the type given;
+    ''' the transfers of p written: local, origin warehouse, type, quantity asked and assigned.</summary>
+    Private Shared Function Reposicion(tipo As Integer, p As String) As String
         Dim hoja = IO.Path.Combine(IO.Path.GetTempPath(), p & ".xlsx")
         Dim plantilla As New DataTable
         For Each c In {"Local Origen", "Local Destino", "sku", "cantidad"} : plantilla.Columns.Add(c) : Next
@@ -249,7 +246,9 @@ Public Class PantallasInventarioReposicionTests
             End Using
         End Using
         IO.File.Delete(hoja)
-    End Sub
+        Return Convert.ToString(Ejecutar("SELECT string_agg(c.idlocal || ' ' || c.idalmacen_origen || ' ' || c.idtipo || ' ' || CAST(d.cantidad AS int) || ' ' || CAST(d.cantidad_asignada AS int), ';') " &
+                                         "FROM reposicion_detalle d JOIN reposicion_cabecera c ON c.idreposicion = d.idreposicion WHERE d.codigo_producto = @p", "@p", p))
+    End Function
 
     ''' <summary>Importar Reposiciones > Plantilla writes the template's columns, not those of the transfer list its grid was designed with.</summary>
     <Fact>

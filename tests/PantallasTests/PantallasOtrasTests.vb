@@ -35,12 +35,7 @@ Public Class PantallasOtrasTests
             Using pantalla As New ProductoTelasEdit
                 pantalla.Id_Registro = ""
                 pantalla.Show()
-                Ctl(pantalla, "cbCategoria").EditValue = 3
-                Ctl(pantalla, "cbLinea").EditValue = 1
-                Ctl(pantalla, "cbSubLinea").EditValue = 1
-                Ctl(pantalla, "cbUnidadMedida").EditValue = "01"
-                Ctl(pantalla, "cbMarca").EditValue = 1
-                Ctl(pantalla, "cboTemporada").Codigo = "8"
+                DatosDeTela(pantalla)
                 Ctl(pantalla, "cboCaracteristicasColorTelas").Codigo = "2802"
                 Ctl(pantalla, "cboNombreTela").Codigo = CStr(tela)
                 Dim colores As DataTable = Ctl(pantalla, "GridControl1").DataSource
@@ -56,8 +51,7 @@ Public Class PantallasOtrasTests
             Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM producto_caracteristica WHERE codigo_producto = @c AND iditem = @t", "@c", cod, "@t", tela)))
         Finally
             Ejecutar("DELETE FROM caracteristica_item WHERE iditem = @t", "@t", tela)
-            Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto IN (SELECT codigo_producto FROM producto WHERE codigo_padre = @c OR codigo_producto = @c)", "@c", If(cod, ""))
-            Ejecutar("DELETE FROM producto WHERE codigo_padre = @c OR codigo_producto = @c", "@c", If(cod, ""))
+            BorrarTela(If(cod, ""))
         End Try
     End Sub
 
@@ -82,8 +76,7 @@ Public Class PantallasOtrasTests
             Assert.Equal(cod & "VBL:280202," & cod & "VNG:280203", Ejecutar("SELECT string_agg(p.codigo_producto || ':' || x.iditem, ',' ORDER BY x.iditem) FROM producto p " &
                          "JOIN producto_caracteristica x ON x.codigo_producto = p.codigo_producto WHERE p.codigo_padre = @c AND p.codigo_producto <> @c", "@c", cod))
         Finally
-            Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto IN (SELECT codigo_producto FROM producto WHERE codigo_padre = @c OR codigo_producto = @c)", "@c", cod)
-            Ejecutar("DELETE FROM producto WHERE codigo_padre = @c OR codigo_producto = @c", "@c", cod)
+            BorrarTela(cod)
         End Try
     End Sub
 
@@ -95,12 +88,7 @@ Public Class PantallasOtrasTests
         Try
             Using pantalla As New ProductoEdit_talraDor
                 pantalla.Show()
-                Ctl(pantalla, "cbCategoria").EditValue = 3
-                Ctl(pantalla, "cbLinea").EditValue = 1
-                Ctl(pantalla, "cbSubLinea").EditValue = 1
-                Ctl(pantalla, "cbUnidadMedida").EditValue = "01"
-                Ctl(pantalla, "cbMarca").EditValue = 1
-                Ctl(pantalla, "cboTemporada").Codigo = "8"
+                DatosDeTela(pantalla)
                 Ctl(pantalla, "txtGenerico").EditValue = cod
                 Ctl(pantalla, "txtProducto").EditValue = "TELA COLORES"
                 Ctl(pantalla, "cboCaracteristicasColorTelas").Buscar(False, "")
@@ -111,9 +99,22 @@ Public Class PantallasOtrasTests
             Assert.Equal("COLORES VERDE", Ejecutar("SELECT c.identificador || ' ' || i.item FROM producto p JOIN producto_caracteristica x ON x.codigo_producto = p.codigo_producto " &
                          "JOIN caracteristica_item i ON i.iditem = x.iditem JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica WHERE p.codigo_padre = @c AND p.codigo_producto <> @c", "@c", cod))
         Finally
-            Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto IN (SELECT codigo_producto FROM producto WHERE codigo_padre = @c OR codigo_producto = @c)", "@c", cod)
-            Ejecutar("DELETE FROM producto WHERE codigo_padre = @c OR codigo_producto = @c", "@c", cod)
+            BorrarTela(cod)
         End Try
+    End Sub
+
+    ''' <summary>A fabric's data in a fabric editor: TELAS, TEJIDO PLANO, JERSEY, unit 01, brand 1, season VERANO.</summary>
+    Private Shared Sub DatosDeTela(pantalla As Form)
+        For Each d In {("cbCategoria", CObj(3)), ("cbLinea", 1), ("cbSubLinea", 1), ("cbUnidadMedida", "01"), ("cbMarca", 1)}
+            Ctl(pantalla, d.Item1).EditValue = d.Item2
+        Next
+        Ctl(pantalla, "cboTemporada").Codigo = "8"
+    End Sub
+
+    ''' <summary>Deletes the fabric cod, its children and their characteristics.</summary>
+    Private Shared Sub BorrarTela(cod As String)
+        Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto IN (SELECT codigo_producto FROM producto WHERE codigo_padre = @c OR codigo_producto = @c)", "@c", cod)
+        Ejecutar("DELETE FROM producto WHERE codigo_padre = @c OR codigo_producto = @c", "@c", cod)
     End Sub
 
     <Fact>
