@@ -42,6 +42,16 @@ Module Pantalla
         Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = "Error").ToList()
     End Function
 
+    ''' <summary>Pumps the messages until the screen's worker has ended and its RunWorkerCompleted has run: a screen closed with its worker
+    ''' still running reports the end (an Error alert when it failed) into whichever later test pumps messages.</summary>
+    Sub Terminado(trabajo As System.ComponentModel.BackgroundWorker)
+        Dim limite = Now.AddSeconds(60)
+        Do While trabajo.IsBusy AndAlso Now < limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
     ''' <summary>Adds a line of the quantity for each product to the table of the screen's grid GridControl1, as its product picker would.</summary>
     Sub Lineas(pantalla As Form, cantidad As Decimal, ParamArray productos() As String)
         Dim tabla = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)

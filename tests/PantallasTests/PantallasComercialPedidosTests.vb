@@ -23,6 +23,7 @@ Public Class PantallasComercialPedidosTests
     Private Shared Function Facturar(idpedido As Integer, ParamArray atender() As Object) As DataTable
         Using pantalla As New FacturarPedidos
             pantalla.Show()
+            Ctl(pantalla, "cbAlmacen").EditValue = "91"   ' the web warehouse whose orders are listed (Buscar asks for it; saving lists them again)
             Dim tb = New Pedidos_BL().TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & idpedido)
             pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
             Ctl(pantalla, "gcPrincipal").DataSource = tb
@@ -36,6 +37,7 @@ Public Class PantallasComercialPedidosTests
             Ctl(pantalla, "cboMotivo").EditValue = "02"
             Ctl(pantalla, "cbFormaPago").EditValue = "001"
             pantalla.Grabar_Venta()
+            Terminado(Ctl(pantalla, "hiloDatos"))
             Return det
         End Using
     End Function

@@ -190,8 +190,8 @@ Public Class PantallasDistribucionTests
         Using pantalla As New AnalisisLiquidacion
             pantalla.Show()
             Ctl(pantalla, "cboVendedores").Codigo = "3"
-            Ctl(pantalla, "cboOrdenDistribucion").Codigo = CStr(od)
-            pantalla.hilo_inicio()
+            Ctl(pantalla, "cboOrdenDistribucion").Codigo = CStr(od)   ' the order chosen is analysed on the screen's worker
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
             Dim campo = Function(n As String) GetType(AnalisisLiquidacion).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(pantalla)
             Assert.Equal("", campo("msje_error"))
             Assert.Equal(4D, CDec(DirectCast(campo("TB"), DataTable).Select("tipo_movimiento = '3. CONSOLIDADO'").Single()("cantidad")))

@@ -101,6 +101,10 @@ Public Class PantallasEditoresTests
                 Application.DoEvents()
                 Dim grupos = DirectCast(Ctl(lista, "GridControl1"), Control).Controls.OfType(Of DataGridView)().Single()
                 grupos.Focus()
+                ' Editar with no group chosen shows its alert, which stays open while the group is edited (as an earlier screen's alert stays until its timer ends)
+                Ctl(lista, "GridView2").FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle
+                DirectCast(Ctl(lista, "btnEditar"), BarItem).PerformClick()
+                Ctl(lista, "GridView2").FocusedRowHandle = 0
                 t.Start()
                 DirectCast(Ctl(lista, "btnEditar"), BarItem).PerformClick()   ' F2 opens the group; closing it hands the keys back to the list
                 t.Stop()

@@ -122,6 +122,7 @@ Public Class PantallasKTests
         Try
             Using pantalla As New FacturarPedidos
                 pantalla.Show()
+                Ctl(pantalla, "cbAlmacen").EditValue = "91"   ' the web warehouse whose orders are listed (Buscar asks for it; saving lists them again)
                 Dim tb = BL.TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & BE.IDPEDIDO)
                 tb.Columns.Add("ok", GetType(Boolean))
                 pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
@@ -138,6 +139,7 @@ Public Class PantallasKTests
                 Ctl(pantalla, "cbFormaPago").EditValue = "001"
                 Dim guia = CInt(Ctl(pantalla, "txtNumeroDocumentoAlmacen").EditValue)
                 pantalla.Grabar_Venta()
+                Terminado(Ctl(pantalla, "hiloDatos"))
                 idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
                 Assert.NotNull(idt)
                 Assert.Equal(177D, CDec(Ejecutar("SELECT importe_total FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt)))
@@ -182,6 +184,7 @@ Public Class PantallasKTests
             Assert.NotNull(codigo)
             Using pantalla As New FacturarPedidos
                 pantalla.Show()
+                Ctl(pantalla, "cbAlmacen").EditValue = "91"   ' the web warehouse whose orders are listed (Buscar asks for it; saving lists them again)
                 Dim tb = BL.TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & BE.IDPEDIDO)
                 pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
                 Ctl(pantalla, "gcPrincipal").DataSource = tb
@@ -195,6 +198,7 @@ Public Class PantallasKTests
                 Ctl(pantalla, "cboMotivo").EditValue = codigo
                 Assert.False(Ctl(pantalla, "cbMovimiento").Enabled)
                 pantalla.Grabar_Venta()
+                Terminado(Ctl(pantalla, "hiloDatos"))
                 idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
                 Assert.Equal("003", Ejecutar("SELECT codigo_documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt))
             End Using

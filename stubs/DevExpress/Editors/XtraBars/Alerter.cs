@@ -76,6 +76,15 @@ namespace DevExpress.XtraBars.Alerter
             }
 
             protected override bool ShowWithoutActivation => true;
+
+            /// <summary>Mono gives the keyboard to every form it shows, whatever ShowWithoutActivation says, and the screen below lost it to
+            /// the alert (a form that can't be focused while it is shown keeps it where it was).</summary>
+            protected override void SetVisibleCore(bool value)
+            {
+                Enabled = !value;
+                base.SetVisibleCore(value);
+                Enabled = true;
+            }
             protected override void Dispose(bool disposing) { if (disposing) { timer.Dispose(); hover.Dispose(); } base.Dispose(disposing); }
         }
     }
