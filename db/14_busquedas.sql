@@ -48,7 +48,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (18, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT a.codigo_ubigeo_real AS codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01'''),
     (5041, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT a.codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01'''),
     (5043, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT a.codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01'''),
-    (5058, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT a.codigo_ubigeo_real AS codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01''')
+    (5058, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT COALESCE(NULLIF(a.codigo_ubigeo_real, ''''), CAST(a.codigo_ubigeo AS varchar(6))) AS codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01''')
 ON CONFLICT DO NOTHING;
 
 -- Catalogs that kinds list and no other file holds: a customer's cluster, business type, customer type, guarantee and

@@ -33,6 +33,12 @@ Partial Public Class HD_ClienteEdit
                 txtCelular.EditValue = BE.Movil
                 txtDia.EditValue = BE.Cumpleanio_dia
                 If Val(BE.Cumpleanio_mes) > 0 Then cbMes.EditValue = CType(CInt(Val(BE.Cumpleanio_mes)), Definiciones.eMeses)
+                ' The city, fax and contact are kept on the contact that Grabar writes (the first).
+                If BE.Contactos IsNot Nothing AndAlso BE.Contactos.Count > 0 Then
+                    txtCiudad.EditValue = BE.Contactos(0).Ciudad
+                    txtFax.EditValue = BE.Contactos(0).Telefono2
+                    txtContacto.EditValue = BE.Contactos(0).Contacto
+                End If
                 Dim canal = Persona_BL.traerCanalCliente(_Id_Registro)
                 cboClienteCanalCliente.Codigo = canal.Idcanal
                 cboListaPrecios.Codigo = canal.Idlista

@@ -145,6 +145,44 @@ Public Class ComercialTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ManClienteEditGrabaUnaEmpresaSinDistrito()
+        Dim ruc = RucNuevo()
+        Try
+            Using pantalla As New Man_Cliente_Edit With {.Id_Registro = 0}
+                pantalla.Show()
+                Ctl(pantalla, "btnPerJuridica").Checked = True
+                Ctl(pantalla, "cbTipoDoc").EditValue = "01"
+                Ctl(pantalla, "txtNroDoc").EditValue = ruc
+                Ctl(pantalla, "txtRazonSocial").EditValue = "EMPRESA SD " & ruc
+                Ctl(pantalla, "txtDireccion").EditValue = "AV. SD 1"
+                Ctl(pantalla, "txtEmail").EditValue = "ventas@sd.example"
+                pantalla.Grabar()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+        Finally
+            BorrarCliente(ruc)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HDClienteEditMuestraYConservaLaCiudadYElFaxDelCliente()
+        Dim ruc = RucNuevo()
+        Try
+            Dim id = Persona_BL.Nuevo(New Persona_BE With {.Persona = "EMPRESA HD " & ruc, .Flag_PNatural = "N", .Tipo_Identidad = "01", .Numero_Identidad = ruc,
+                .Contactos = New List(Of Persona_BE.ContactoBE) From {New Persona_BE.ContactoBE With {.Secuencia = 1, .Ciudad = "AREQUIPA", .Telefono2 = "054223344"}}}, 1)
+            Using pantalla As New HD_ClienteEdit With {.Id_Registro = id}
+                pantalla.Show()
+                Assert.Equal("AREQUIPA 054223344", Ctl(pantalla, "txtCiudad").EditValue & " " & Ctl(pantalla, "txtFax").EditValue)
+                Ctl(pantalla, "btnGrabar").PerformClick()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+            Assert.Equal("AREQUIPA 054223344", Ejecutar("SELECT ciudad || ' ' || telefono2 FROM persona_contacto WHERE idpersona = @i", "@i", id))
+        Finally
+            BorrarCliente(ruc)
+        End Try
+    End Sub
+
     ''' <summary>A well-formed company RUC (prefix 20, check digit as Persona_BL.Verifica_RUC computes it) that no customer has.</summary>
     Private Shared Function RucNuevo() As String
         Dim ruc = "20" & CStr(New Random().Next(10000000, 99999999)), suma = 0
