@@ -370,15 +370,16 @@ Public Class Kardex_BL
 
     ''' <summary>Exits (guides) with quantities not yet invoiced; Filtro is given SQL over the header (alias a).</summary>
     Public Shared Function salidasPorFacturar(ByVal IdAlmacen As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla(Cabecera & PorFacturar & Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
+        Return Datos.Tabla("SELECT a.* FROM (" & PorFacturar & ") a WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
     End Function
 
-    Private Const PorFacturar As String = " AND a.tipo_movimiento = 'S' AND a.codigo_estado <> '05' AND (@a = 0 OR a.idalmacen = @a) AND EXISTS (SELECT 1 FROM detalle_kardex x " &
+    ''' <summary>The screens give whole days (fecha between 'yyyyMMdd' and 'yyyyMMdd'): fecha is the guide's day, so a guide of the last day is in at any hour.</summary>
+    Private Shared ReadOnly PorFacturar As String = Cabecera.Replace(" a.fecha,", " CAST(a.fecha AS date) AS fecha,") & " AND a.tipo_movimiento = 'S' AND a.codigo_estado <> '05' AND (@a = 0 OR a.idalmacen = @a) AND EXISTS (SELECT 1 FROM detalle_kardex x " &
         "WHERE x.idkardex = a.idkardex AND x.cantidad > x.cantidad_facturada)"
 
     ''' <summary>The same guides with the order their lines serve (rc: idpedido), which the wholesale screen's filter and lines read.</summary>
     Public Shared Function salidasPorFacturarMayorista(ByVal IdAlmacen As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla("SELECT a.*, rc.idpedido, (SELECT p.comentario FROM pedido p WHERE p.idpedido = rc.idpedido) AS comentario FROM (" & Cabecera & PorFacturar & ") a " &
+        Return Datos.Tabla("SELECT a.*, rc.idpedido, (SELECT p.comentario FROM pedido p WHERE p.idpedido = rc.idpedido) AS comentario FROM (" & PorFacturar & ") a " &
                            "LEFT JOIN (SELECT x.idkardex, MAX(x.idpedido) AS idpedido FROM detalle_kardex x GROUP BY x.idkardex) rc ON rc.idkardex = a.idkardex WHERE 1 = 1" &
                            Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
     End Function

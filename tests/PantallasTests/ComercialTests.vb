@@ -123,7 +123,7 @@ Public Class ComercialTests
     End Sub
 
     <Fact>
-    Public Sub ManClienteEditGrabaTelefonoYCiudadDeUnaEmpresaSinPedirleSexo()
+    Public Sub ManClienteEditGrabaTelefonoYCiudadDeUnaEmpresaSinPedirleSexoNiDistrito()
         Dim ruc = RucNuevo()
         Try
             Using pantalla As New Man_Cliente_Edit With {.Id_Registro = 0}
@@ -136,30 +136,9 @@ Public Class ComercialTests
                 Ctl(pantalla, "txtTelefono").EditValue = "014445555"
                 Ctl(pantalla, "txtEmail").EditValue = "compras@hc.example"
                 Ctl(pantalla, "txtCiudad").EditValue = "LIMA"
-                Ctl(pantalla, "busDistrito").Codigo = "150122"
                 pantalla.Grabar()
             End Using
             Assert.Equal("014445555 LIMA", Ejecutar("SELECT telefono || ' ' || ciudad FROM persona WHERE numero_identidad = @n", "@n", ruc))
-        Finally
-            BorrarCliente(ruc)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub ManClienteEditGrabaUnaEmpresaSinDistrito()
-        Dim ruc = RucNuevo()
-        Try
-            Using pantalla As New Man_Cliente_Edit With {.Id_Registro = 0}
-                pantalla.Show()
-                Ctl(pantalla, "btnPerJuridica").Checked = True
-                Ctl(pantalla, "cbTipoDoc").EditValue = "01"
-                Ctl(pantalla, "txtNroDoc").EditValue = ruc
-                Ctl(pantalla, "txtRazonSocial").EditValue = "EMPRESA SD " & ruc
-                Ctl(pantalla, "txtDireccion").EditValue = "AV. SD 1"
-                Ctl(pantalla, "txtEmail").EditValue = "ventas@sd.example"
-                pantalla.Grabar()
-                Assert.Equal("1", pantalla.Tag)
-            End Using
         Finally
             BorrarCliente(ruc)
         End Try

@@ -13,20 +13,25 @@ Public Class PantallasKTests
     <Fact>
     Public Sub FacturarGuiasFacturaElSaldoDeLaGuiaMarcada()
         Dim id = CInt(Now.Ticks Mod 100000000) + 800000000
-        Ejecutar("INSERT INTO kardex (idkardex, idalmacen, codigo_documento, numero_serie, numero_documento, fecha, tipo_movimiento, idpersona, codigo_estado) " &
-                 "VALUES (@k, 1, '005', 1, 78, @f, 'S', 1, '01')", "@k", id, "@f", Now)
+        Ejecutar("INSERT INTO kardex (idkardex, idalmacen, codigo_documento, numero_serie, numero_documento, fecha, idmovimiento, tipo_movimiento, idpersona, codigo_estado) " &
+                 "VALUES (@k, 1, '005', 1, 78, @f, 2, 'S', 1, '01')", "@k", id, "@f", Now)
         Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, cantidad_facturada, precio_venta) VALUES (@k, 1, '1000100001', '01', 10, 4, 40.06)", "@k", id)
         Dim idt As Object = Nothing
         Dim antes = CInt(Ejecutar("SELECT COALESCE(MAX(idtransaccion), 0) FROM cabecera_documento"))
         Try
             Using pantalla As New FacturarGuias
                 pantalla.Show()
-                Dim tb = Kardex_BL.salidasPorFacturar(0, "a.idkardex = " & id)
-                tb.Columns.Add("ok", GetType(Boolean))
-                tb.Rows(0)("ok") = False
-                pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
-                Ctl(pantalla, "gcPrincipal").DataSource = tb
-                Ctl(pantalla, "gvPrincipal").SetRowCellValue(0, "ok", True)
+                ' The customer's sale guides of the range the screen starts with (today) list the guide, made at this hour.
+                Ctl(pantalla, "busCliente2").Codigo = "1"
+                Dim vista = Ctl(pantalla, "gvPrincipal")
+                Dim hasta = Now.AddSeconds(20)
+                While vista.RowCount = 0 AndAlso Now < hasta
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(50)
+                End While
+                For h = 0 To vista.RowCount - 1
+                    If CInt(vista.GetRowCellValue(h, "idkardex")) = id Then vista.SetRowCellValue(h, "ok", True)
+                Next
                 Ctl(pantalla, "busCliente").Codigo = "1"
                 Ctl(pantalla, "busDocumento").Codigo = "001"
                 Ctl(pantalla, "cbFormaPago").EditValue = "001"
