@@ -123,7 +123,7 @@ Public Class ComercialTests
     End Sub
 
     <Fact>
-    Public Sub ManClienteEditGrabaTelefonoYCiudadDeUnaEmpresaSinPedirleSexo()
+    Public Sub ManClienteEditGrabaTelefonoYCiudadDeUnaEmpresaSinPedirleSexoNiDistrito()
         Dim ruc = RucNuevo()
         Try
             Using pantalla As New Man_Cliente_Edit With {.Id_Registro = 0}
@@ -136,10 +136,27 @@ Public Class ComercialTests
                 Ctl(pantalla, "txtTelefono").EditValue = "014445555"
                 Ctl(pantalla, "txtEmail").EditValue = "compras@hc.example"
                 Ctl(pantalla, "txtCiudad").EditValue = "LIMA"
-                Ctl(pantalla, "busDistrito").Codigo = "150122"
                 pantalla.Grabar()
             End Using
             Assert.Equal("014445555 LIMA", Ejecutar("SELECT telefono || ' ' || ciudad FROM persona WHERE numero_identidad = @n", "@n", ruc))
+        Finally
+            BorrarCliente(ruc)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HDClienteEditMuestraYConservaLaCiudadYElFaxDelCliente()
+        Dim ruc = RucNuevo()
+        Try
+            Dim id = Persona_BL.Nuevo(New Persona_BE With {.Persona = "EMPRESA HD " & ruc, .Flag_PNatural = "N", .Tipo_Identidad = "01", .Numero_Identidad = ruc,
+                .Contactos = New List(Of Persona_BE.ContactoBE) From {New Persona_BE.ContactoBE With {.Secuencia = 1, .Ciudad = "AREQUIPA", .Telefono2 = "054223344"}}}, 1)
+            Using pantalla As New HD_ClienteEdit With {.Id_Registro = id}
+                pantalla.Show()
+                Assert.Equal("AREQUIPA 054223344", Ctl(pantalla, "txtCiudad").EditValue & " " & Ctl(pantalla, "txtFax").EditValue)
+                Ctl(pantalla, "btnGrabar").PerformClick()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+            Assert.Equal("AREQUIPA 054223344", Ejecutar("SELECT ciudad || ' ' || telefono2 FROM persona_contacto WHERE idpersona = @i", "@i", id))
         Finally
             BorrarCliente(ruc)
         End Try
