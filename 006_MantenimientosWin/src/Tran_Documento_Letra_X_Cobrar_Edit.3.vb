@@ -104,6 +104,8 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
             Documento_Transaccion_BE.Autorizacion = ""
 
             Documento_Transaccion_BE.Numero_Documento = dr.Item("documento")
+            ' A letter the credit already issued (reopened) is updated, not issued again.
+            If Not IsDBNull(dr.Item("idtransaccion")) Then Documento_Transaccion_BE.IdTransaccion = dr.Item("idtransaccion")
             Documento_Transaccion_BE.Fecha_Documento = BE.Fecha
             Documento_Transaccion_BE.Tipo_Persona = BE.Tipo_Persona
             Documento_Transaccion_BE.IdPersona = BE.IdPersona

@@ -192,6 +192,33 @@ Public Class PantallasFinanzasTests
         Assert.Equal(80D, PorCobrar(doc).Value)
     End Sub
 
+    ''' <summary>Letras x Cobrar (307): a credit opened again and saved updates its letter (it is not issued again) and keeps the invoice it cancels
+    ''' settled in Facturación (299).</summary>
+    <Fact>
+    Public Sub CreditoReabiertoConservaSuLetra()
+        Dim doc = VentaAlCredito(40D, 15)
+        Dim letra As New Documento_Transaccion_BE With {.Codigo_Documento = Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar"), .Numero_Serie = 1,
+            .Numero_Documento = 62, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(15), .IdPersona = 15, .Tipo_Persona = 1, .Codigo_Moneda = "01",
+            .Tipo_Cambio = 3.75D, .Importe_Total = 40D, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)}
+        Dim id = Credito_BL.Nuevo(New Credito_BE With {.Fecha = Today, .Importe = 40D, .Tipo_Cambio = 3.75D, .Glosa = "CREDITO REABIERTO", .Codigo_Moneda = "01",
+            .IdPersona = 15, .Tipo_Persona = 1, .Detalles = New List(Of Credito_BE.DetalleBE)}, Nothing, Nothing, New List(Of Documento_Transaccion_BE) From {letra},
+            New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = doc.IdTransaccion, .fecha = Today,
+            .codigo_moneda = "01", .importe = 40D, .importe_mn = 40D, .importe_me = 10.67D, .tipo_cambio = 3.75D}})
+        Using F As New Tran_Documento_Letra_X_Cobrar_Edit With {.Id_Registro = id, .Padre = New Tran_Documento_Letra_X_Cobrar}, t As New Timer With {.Interval = 200}
+            ' The voucher's print dialog that follows the save is closed without printing.
+            AddHandler t.Tick, Sub()
+                                   For Each v In Application.OpenForms.OfType(Of Tran_Voucher_Imprimir).ToList()
+                                       v.Close()
+                                   Next
+                               End Sub
+            F.Show()
+            t.Start()
+            Confirmando(AddressOf F.Grabar)
+        End Using
+        Assert.Equal(1L, CLng(Ejecutar("SELECT COUNT(*) FROM credito_documento WHERE idcredito = @c", "@c", id)))
+        Assert.Null(PorCobrar(doc))
+    End Sub
+
     ''' <summary>An Ecuador retention counts once, in the receivables (298) and in Facturación (299), also when it is corrected in Retenciones (308).</summary>
     <Fact>
     Public Sub RetencionCorregidaCuentaUnaVez()
