@@ -50,4 +50,28 @@ Public Class PantallasColasTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub BandejaPedidosECMuestraElAvisoDelPedidoQueNoCarga()
+        Dim numero = CStr(Now.Ticks Mod 100000000)
+        Call New RabbitMQ.DescargarColaMQPedidosEC().Nuevo("{""order_number"":" & numero & ",""line_items"":[]}", "eco_shopify.1.pedidos_down", General.ConexionMQ(), "SERVIDOR")
+        Try
+            Using pantalla As New BandejaColasPedidosEC
+                pantalla.Show()
+                Dim antes = Errores()
+                pantalla.Hilo1() ' the timer's pass, on the tray's worker
+                Dim limite = Now.AddSeconds(20)
+                Dim avisos As New List(Of System.Windows.Forms.Form)
+                While avisos.Count = 0 AndAlso Now < limite
+                    System.Windows.Forms.Application.DoEvents()
+                    avisos = Errores().Except(antes).Where(Function(f) Not f.InvokeRequired).ToList()
+                End While
+                ' The order without lines is not loaded: the tray reports it in a window of the program's thread and leaves it in 09.
+                Assert.NotEmpty(avisos)
+                Assert.Equal("09", Ejecutar("SELECT estado FROM torberio_queue.dbo.QUEUE_MQ WHERE queue = 'eco_shopify.1.pedidos_down' AND IDORDER = @o", "@o", numero))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM torberio_queue.dbo.QUEUE_MQ WHERE queue = 'eco_shopify.1.pedidos_down' AND IDORDER = @o", "@o", numero)
+        End Try
+    End Sub
+
 End Class

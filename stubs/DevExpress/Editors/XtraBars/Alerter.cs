@@ -27,6 +27,12 @@ namespace DevExpress.XtraBars.Alerter
         {
             try
             {
+                // A tray reports from its background worker: the window opens on the owner's thread, which runs its timers.
+                if (owner != null && owner.InvokeRequired)
+                {
+                    owner.BeginInvoke((Action)(() => Show(owner, caption, text, hotTrackedText, image)));
+                    return;
+                }
                 var f = new AlertForm(this, caption, text, hotTrackedText, image);
                 f.Show();
             }
