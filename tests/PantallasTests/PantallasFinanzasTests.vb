@@ -11,9 +11,9 @@ Public Class PantallasFinanzasTests
     End Sub
 
     ''' <summary>A credit invoice (30 days) of one line for the amount, as Reg. Doc. Ventas saves it.</summary>
-    Private Shared Function VentaAlCredito(importe As Decimal) As Documento_Transaccion_BE
+    Private Shared Function VentaAlCredito(importe As Decimal, Optional persona As Integer = 3) As Documento_Transaccion_BE
         Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
-            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe,
+            .IdPersona = persona, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe,
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
             .Precio_Unitario = importe, .Importe_Total = importe}})}
         Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
@@ -130,6 +130,118 @@ Public Class PantallasFinanzasTests
         Assert.Equal(40D, CDec(Pendiente()(0)("pendiente")))
         Cancelar(40D)
         Assert.Empty(Pendiente())
+        Assert.Equal("12", Documento_Transaccion_BL.Obtener_Cabecera_Light(doc.IdTransaccion).Codigo_Estado)
+    End Sub
+
+    ''' <summary>What Facturación (299) offers to collect of the document (its menu's list, 9502); Nothing when it is not offered.</summary>
+    Private Shared Function PorCobrar(doc As Documento_Transaccion_BE) As Decimal?
+        Dim filas = Busqueda_Nuevo_BL.Listar("", "", 9502, False, True).Select("codigo_movimiento_caja=" & doc.IdTransaccion)
+        Return If(filas.Length = 0, CType(Nothing, Decimal?), CDec(filas(0)("pendiente")))
+    End Function
+
+    ''' <summary>Compensación (293): an invoice compensated in full is no longer offered in Facturación (299); the compensation saved again
+    ''' without it offers it again.</summary>
+    <Fact>
+    Public Sub CompensacionSaldaElDocumentoEnFacturacion()
+        Dim doc = VentaAlCredito(70D)
+        Dim BE As New Compensacion_BE With {.Fecha = Today, .Glosa = "COMPENSACION VENTA", .Importe = 70D, .Tipo_Cambio = 3.75D, .IdPersona = 3, .Tipo_Persona = 1,
+            .Codigo_Moneda = "01", .Por_Pagar = "N", .Por_Cobrar = "S", .Detalles = New List(Of Compensacion_BE.DetalleBE)}
+        ' What Tran_Compensacion_Edit.Grabar_Movimiento_Documento gives for the document's line.
+        Dim cobro As New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = doc.IdTransaccion,
+            .fecha = Today, .codigo_moneda = "01", .importe = 70D, .importe_mn = 70D, .importe_me = 18.67D, .tipo_cambio = 3.75D}}
+        BE.IdCompensacion = Compensacion_BL.Nuevo(BE, New List(Of Provision_BE.MovimientoBE), Nothing, cobro)
+        Assert.Null(PorCobrar(doc))
+        Compensacion_BL.Actualiza(BE, New List(Of Provision_BE.MovimientoBE), Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE))
+        Assert.Equal(70D, PorCobrar(doc).Value)
+    End Sub
+
+    ''' <summary>Compensación (293): a compensation opened again and saved keeps compensating its document, which stays settled in Facturación (299)
+    ''' however often it is saved.</summary>
+    <Fact>
+    Public Sub CompensacionReabiertaConservaSuDocumento()
+        Dim doc = VentaAlCredito(50D, 15)
+        ' Its lines as the screen saves them (Grabar_Compensacion): the document's on the Haber, positive when collecting, and its counterpart.
+        Dim Linea = Function(cuenta As String, importe As Decimal, idt As Integer) New Compensacion_BE.DetalleBE With {.Cuenta = cuenta, .IdPersona = 15, .Tipo_Persona = 1,
+            .Glosa = "", .Codigo_Documento = If(idt > 0, "001", ""), .Documento = If(idt > 0, "001-" & doc.Numero_Documento, ""), .Codigo_Moneda = "01", .Centro_Costo = "",
+            .DH = "H", .Importe = importe, .No_Registrado = If(idt > 0, "N", "S"), .Adelanto = "N", .Analitico_Contable = "", .Partida = "", .Codigo_Banco = "",
+            .Cuenta_Banco = "", .Tipo_Cambio = 3.75D, .Tipo_Cambio_Original = 3.75D, .IdTransaccion = idt}
+        Dim BE As New Compensacion_BE With {.Fecha = Today, .Glosa = "COMPENSACION REABIERTA", .Tipo_Cambio = 3.75D, .IdPersona = 15, .Tipo_Persona = 1,
+            .Codigo_Moneda = "01", .Por_Pagar = "N", .Por_Cobrar = "S", .Detalles = New List(Of Compensacion_BE.DetalleBE) From {Linea("", 50D, doc.IdTransaccion), Linea("1041", -50D, 0)}}
+        Dim id = Compensacion_BL.Nuevo(BE, New List(Of Provision_BE.MovimientoBE), Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE) From {
+            New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_moneda = "01", .importe = 50D, .importe_mn = 50D,
+            .importe_me = 13.33D, .tipo_cambio = 3.75D}})
+        For vez = 1 To 2
+            Using F As New Tran_Compensacion_Edit With {.Id_Registro = id, .Padre = New Tran_Compensacion}
+                F.Show()
+                Confirmando(AddressOf F.Grabar)
+            End Using
+        Next
+        Assert.Null(PorCobrar(doc))
+    End Sub
+
+    ''' <summary>Letras x Cobrar (307): an invoice the credit no longer cancels, once the credit is saved again, is offered in Facturación (299).</summary>
+    <Fact>
+    Public Sub CreditoEditadoDevuelveElDocumentoQueYaNoCancela()
+        Dim doc = VentaAlCredito(80D)
+        Dim BE As New Credito_BE With {.Fecha = Today, .Importe = 80D, .Tipo_Cambio = 3.75D, .Glosa = "CREDITO", .Codigo_Moneda = "01", .IdPersona = 3, .Tipo_Persona = 1,
+            .Detalles = New List(Of Credito_BE.DetalleBE)}
+        BE.IdCredito = Credito_BL.Nuevo(BE, Nothing, Nothing, Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
+            .idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_moneda = "01", .importe = 80D, .importe_mn = 80D, .importe_me = 21.33D, .tipo_cambio = 3.75D}})
+        Assert.Null(PorCobrar(doc))
+        Credito_BL.Actualiza(BE, Nothing, Nothing, Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE))
+        Assert.Equal(80D, PorCobrar(doc).Value)
+    End Sub
+
+    ''' <summary>An Ecuador retention counts once, in the receivables (298) and in Facturación (299), also when it is corrected in Retenciones (308).</summary>
+    <Fact>
+    Public Sub RetencionCorregidaCuentaUnaVez()
+        Dim doc = VentaAlCredito(90D)
+        ' As Tran_Documento_Venta_Ecuador_Edit.retencion saves it: the retention and its collection.
+        Documento_Transaccion_BL.guardaRetencionEcuador(New Retencion_BE With {.Idtransaccion = doc.IdTransaccion, .Numero_establecimiento = 1, .Punto_emision = 1,
+            .Numero_documento = 61, .Rubro = "RENTA", .Autorizacion = "1", .Porcentaje = 10, .Importe = 9D, .Importe_documento = 90D},
+            New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {.flag_retencion = "S", .idtransaccion = doc.IdTransaccion,
+            .codigo_banco = "", .cuenta_banco = "", .fecha = Now, .importe = 9D, .importe_me = 9D, .importe_mn = 9D, .tipo_cambio = 1, .codigo_moneda = "01"}})
+        Using F As New Retenciones, t As New Timer With {.Interval = 200}
+            ' The retention's dialog: its amount corrected to 10.00, Grabar.
+            AddHandler t.Tick, Sub()
+                                   For Each d In Application.OpenForms.OfType(Of Retencion).ToList()
+                                       Ctl(d, "txtImporte").EditValue = 10D
+                                       Ctl(d, "btnGrabar").PerformClick()
+                                   Next
+                               End Sub
+            F.Show()
+            Dim trabajo = DirectCast(Ctl(F, "BackgroundWorker1"), System.ComponentModel.BackgroundWorker), limite = Now.AddSeconds(60)
+            Do While (trabajo.IsBusy OrElse Ctl(F, "GridControl1").DataSource Is Nothing) AndAlso Now < limite
+                Application.DoEvents()
+            Loop
+            Dim tb = DirectCast(Ctl(F, "GridControl1").DataSource, DataTable)
+            Ctl(F, "GridView1").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idtransaccion = " & doc.IdTransaccion)(0))
+            t.Start()
+            Ctl(F, "btnEditar").PerformClick()
+        End Using
+        Assert.Equal(10D, CDec(Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("importe_acuenta")))
+        Assert.Equal(80D, PorCobrar(doc).Value)
+    End Sub
+
+    ''' <summary>Reg. Doc. Ventas: a sale paid when it is issued, its cash taken in the collection dialog (CobranzaDocumento, on the payments table the
+    ''' screen gives it) and saved as the screen saves its payments (movimientoDocumento), is not offered for collection again in Facturación (299).</summary>
+    <Fact>
+    Public Sub VentaCobradaAlEmitirseNoSeOfreceACobrar()
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today,
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "001", .IdVendedor = 1, .Importe_Total = 60D,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
+            .Precio_Unitario = 60D, .Importe_Total = 60D}})}
+        Dim pagos = Documento_Transaccion_BL.Listar_Todos_Movimientos(0)
+        Using F As New CobranzaDocumento With {.S_Total = 60D, .D_Total = 16D, .Tabla_FPV = pagos}
+            F.Show()
+            F.EfectivoSoles_Actualizar(60D)
+        End Using
+        Dim fila = pagos.Clone()
+        fila.ImportRow(pagos.Rows(0))
+        Dim pago As New Documento_Transaccion_BE.MovimientoBE
+        Util.llenaEntidad(pago, fila)
+        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE) From {pago})
+        Assert.Null(PorCobrar(doc))
         Assert.Equal("12", Documento_Transaccion_BL.Obtener_Cabecera_Light(doc.IdTransaccion).Codigo_Estado)
     End Sub
 
