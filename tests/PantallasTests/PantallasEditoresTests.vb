@@ -72,7 +72,8 @@ Public Class PantallasEditoresTests
                 ' the user opens the look-up of the new-item row, picks the responsible and clicks Grabar with the list still open
                 responsables.CurrentCell = responsables.Rows(0).Cells(0)
                 responsables.BeginEdit(True)
-                Application.DoEvents()
+                Dim limite = Now.AddSeconds(10)   ' the look-up shows once the grid has handled the edit's messages
+                Do : Application.DoEvents() : Loop Until grilla.Controls.OfType(Of Panel)().Any(Function(p) p.Visible) OrElse Now > limite
                 Dim lista = DirectCast(grilla.Controls.OfType(Of Panel)().Single(Function(p) p.Visible).Controls.OfType(Of DevExpress.XtraEditors.LookUpEdit)().Single().Inner, ComboBox)
                 lista.SelectedIndex = lista.Items.IndexOf("RESPONSABLE " & nombre)
                 DirectCast(Ctl(pantalla, "btnGrabar"), BarItem).PerformClick()
