@@ -40,9 +40,10 @@ Partial Public Class Tran_Compensacion_No_Registrado
         _BE.Centro_Costo = busCentroCostos.Codigo & ""
         _BE.Codigo_Documento = busDocumento.Codigo & ""
         _BE.Documento = txtDocumento.EditValue
-        _BE.Doc = busDocumento.Descripcion
-        ' A Haber line counts against the Debe lines (Tran_Compensacion_Edit adds the amounts as they come).
-        _BE.Importe = Math.Abs(CDec(txtImporte.EditValue)) * If(rgDebeHaber.EditValue = "H", -1, 1)
+        _BE.Doc = busDocumento.Descripcion & ""
+        ' A line on the side opposite its documents counts against them (Tran_Compensacion_Edit adds the amounts as they come):
+        ' paying, documents are on the Debe and a Haber line is negative; collecting ("I"), they are on the Haber and a Debe line is.
+        _BE.Importe = Math.Abs(CDec(txtImporte.EditValue)) * If(rgDebeHaber.EditValue = If(_Ingreso_Egreso = "I", "D", "H"), -1, 1)
         _BE.Adelanto = chAdelanto.EditValue
         _BE.DH = rgDebeHaber.EditValue
         _BE.IdAnexo = Val(busAnexo.Codigo)

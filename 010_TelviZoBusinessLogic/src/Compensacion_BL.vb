@@ -113,7 +113,7 @@ Public Class Compensacion_BL
     Public Shared Function Listar_Todos_Detalles(ByVal IdCompensacion As Object) As DataTable
         Return Credito_BL.Vacias(Datos.Tabla("SELECT a.*, 0 AS cheque_item, 0 AS idauditoria_cheque_recibo, CASE WHEN COALESCE(a.partida, '') <> '' THEN 'P' WHEN a.codigo_concepto <> 0 THEN 'O' ELSE 'C' END AS tipo, " &
             "CASE WHEN COALESCE(a.partida, '') <> '' THEN a.partida WHEN a.codigo_concepto <> 0 THEN CAST(a.codigo_concepto AS varchar(10)) ELSE a.cuenta END AS codigo, " &
-            "pc.descripcion, p.persona, d.abreviado || ' ' || COALESCE(a.documento, '') AS doc, '' AS anexo, " &
+            "pc.descripcion, p.persona, COALESCE(d.abreviado, '') || ' ' || COALESCE(a.documento, '') AS doc, '' AS anexo, " &
             "CASE WHEN a.codigo_moneda = '02' THEN a.importe * a.tipo_cambio ELSE a.importe END AS importe_soles, " &
             "CASE WHEN a.codigo_moneda = '02' THEN a.importe ELSE a.importe / NULLIF(a.tipo_cambio, 0) END AS importe_dolares " &
             "FROM compensacion_detalle a INNER JOIN compensacion c ON c.idcompensacion = a.idcompensacion LEFT JOIN plan_contable pc ON pc.cuenta = a.cuenta AND pc.anio = EXTRACT(YEAR FROM c.fecha) " &

@@ -33,6 +33,35 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Collecting (Por Cobrar), the documents are on the Haber: the counterpart on the Debe comes back negative (so the voucher balances)
+    ''' and a line with no document carries an empty one.</summary>
+    <Fact>
+    Public Sub LineaAlDebeDeCompensacionPorCobrarVuelveNegativa()
+        Using dlg As New Tran_Compensacion_No_Registrado With {.Anio = 2026, .Ingreso_Egreso = "I"}
+            dlg.BE.Cuenta = "1041" : dlg.BE.DH = "D" : dlg.BE.Importe = 50D : dlg.BE.Glosa = "BANCO"
+            dlg.Show()
+            Ctl(dlg, "btnGrabar").PerformClick()
+            Assert.Equal(-50D, dlg.BE.Importe)
+            Assert.Equal("", dlg.BE.Doc)
+        End Using
+    End Sub
+
+    ''' <summary>Compensación (293) reopened: its No Registrado line, with no document, is removed by Eliminar.</summary>
+    <Fact>
+    Public Sub LineaNoRegistradaSinDocumentoSeElimina()
+        Dim BE As New Compensacion_BE With {.Fecha = Today, .Glosa = "COMPENSACION ELIMINAR", .Tipo_Cambio = 3.75D, .IdPersona = 15, .Tipo_Persona = 1,
+            .Codigo_Moneda = "01", .Por_Pagar = "N", .Por_Cobrar = "S", .Detalles = New List(Of Compensacion_BE.DetalleBE) From {New Compensacion_BE.DetalleBE With {
+            .Cuenta = "1041", .IdPersona = 15, .Tipo_Persona = 1, .Glosa = "", .Codigo_Documento = "", .Documento = "", .Codigo_Moneda = "01", .Centro_Costo = "",
+            .DH = "D", .Importe = -50D, .No_Registrado = "S", .Adelanto = "N", .Analitico_Contable = "", .Partida = "", .Codigo_Banco = "", .Cuenta_Banco = "",
+            .Tipo_Cambio = 3.75D, .Tipo_Cambio_Original = 3.75D}}}
+        Dim id = Compensacion_BL.Nuevo(BE, New List(Of Provision_BE.MovimientoBE), Nothing, New List(Of Documento_Transaccion_BE.MovimientoBE))
+        Using F As New Tran_Compensacion_Edit With {.Id_Registro = id, .Padre = New Tran_Compensacion}
+            F.Show()
+            Confirmando(AddressOf F.Eliminar)
+            Assert.Equal(0, DirectCast(Ctl(F, "GridControl1").DataSource, DataTable).Rows.Count)
+        End Using
+    End Sub
+
     ''' <summary>A saved credit reopens with the frequency its letters were given (15 days) and keeps its letter.</summary>
     <Fact>
     Public Sub CreditoGuardadoReabreConSuFrecuencia()
