@@ -84,9 +84,9 @@ Public Class Documento_Transaccion_BL
                            "a.flag_inafecto, a.costo_unitario, a.idtransaccion_percepcion, r.documento, r.fecha_documento, a.porc_percepcion, a.importe_percepcion, " &
                            "(SELECT lc.cuenta_vta FROM linea_contable_cuenta lc JOIN cabecera_documento h ON h.idtransaccion = a.idtransaccion WHERE lc.tipo_producto = p.tipo_producto " &
                            "AND lc.idplancontable = (SELECT MAX(pc.idplancontable) FROM plan_contable pc WHERE pc.anio = EXTRACT(YEAR FROM h.fecha_documento))) AS cuenta_vta, " &
-                           "CAST(NULL AS varchar(20)) AS cuenta, a.codigo_producto AS codigo, COALESCE(a.producto, p.producto) AS descripcion, CAST('PRODUCTO' AS varchar(20)) AS tipo, " &
-                           "CAST(NULL AS varchar(20)) AS partida, 0 AS codigo_concepto, CAST('' AS varchar(20)) AS mensualidad, 0 AS anio_afiliado, 0 AS mes_afiliado, CAST('' AS varchar(20)) AS placa_afiliado, (SELECT h.idalmacen FROM cabecera_documento h WHERE h.idtransaccion = a.idtransaccion) AS idalmacen, " &
-                           "um.unidad_medida, CAST(NULL AS varchar(200)) AS glosa, p.codigo_padre, CAST(NULL AS varchar(200)) AS producto2, a.codigo_unimed_sunat, 'N' AS flag_titulo, 'N' AS flag_promocion, 0 AS precio_titulo, CAST(NULL AS varchar(20)) AS numero_guia, 0 AS idkardex " &
+                           "CAST('' AS varchar(20)) AS cuenta, a.codigo_producto AS codigo, COALESCE(a.producto, p.producto) AS descripcion, CAST('PRODUCTO' AS varchar(20)) AS tipo, " &
+                           "CAST('' AS varchar(20)) AS partida, 0 AS codigo_concepto, CAST('' AS varchar(20)) AS mensualidad, 0 AS anio_afiliado, 0 AS mes_afiliado, CAST('' AS varchar(20)) AS placa_afiliado, (SELECT h.idalmacen FROM cabecera_documento h WHERE h.idtransaccion = a.idtransaccion) AS idalmacen, " &
+                           "um.unidad_medida, CAST('' AS varchar(200)) AS glosa, p.codigo_padre, CAST(NULL AS varchar(200)) AS producto2, a.codigo_unimed_sunat, 'N' AS flag_titulo, 'N' AS flag_promocion, 0 AS precio_titulo, CAST(NULL AS varchar(20)) AS numero_guia, 0 AS idkardex " &
                            "FROM detalle_documento a " &
                            "LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto LEFT JOIN unidad_medida um ON um.codigo_unimed = p.codigo_unimed LEFT JOIN cabecera_documento r ON r.idtransaccion = a.idtransaccion_percepcion WHERE a.idtransaccion = @id ORDER BY a.secuencia",
                            "@id", CInt(Val(If(IdTransaccion, 0))))
@@ -487,8 +487,9 @@ Public Class Documento_Transaccion_BL
     End Function
 
     Public Shared Function traerRetenciones(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
-        Return Datos.Tabla("SELECT r.*, c.documento, c.fecha_documento, p.persona, p.numero_identidad FROM retencion r JOIN cabecera_documento c ON c.idtransaccion = r.idtransaccion " &
-            "LEFT JOIN persona p ON p.idpersona = c.idpersona WHERE r.codigo_estado <> '05' AND CAST(r.fecha AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) ORDER BY r.fecha",
+        Return Datos.Tabla("SELECT r.*, LPAD(CAST(r.numero_establecimiento AS varchar(3)), 3, '0') || '-' || LPAD(CAST(r.punto_emision AS varchar(3)), 3, '0') || '-' || LPAD(CAST(r.numero_documento AS varchar(7)), 7, '0') AS documento_retencion, " &
+            "c.documento AS documento_venta, c.fecha_documento, c.idauditoria, p.persona, p.numero_identidad, d.moneda FROM retencion r JOIN cabecera_documento c ON c.idtransaccion = r.idtransaccion " &
+            "LEFT JOIN persona p ON p.idpersona = c.idpersona LEFT JOIN moneda d ON d.codigo_moneda = c.codigo_moneda WHERE r.codigo_estado <> '05' AND CAST(r.fecha AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) ORDER BY r.fecha",
             "@ini", FechaIni, "@fin", FechaFin)
     End Function
 

@@ -285,4 +285,39 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Retenciones (308) lists a retention with its number and its sale document.</summary>
+    <Fact>
+    Public Sub RetencionSeListaConSuNumeroYDocumento()
+        Dim doc = VentaAlCredito(40D)
+        Documento_Transaccion_BL.guardaRetencionEcuador(New Retencion_BE With {.Idtransaccion = doc.IdTransaccion, .Numero_establecimiento = 1, .Punto_emision = 2,
+            .Numero_documento = 62, .Rubro = "RENTA", .Autorizacion = "1", .Porcentaje = 10, .Importe = 4D, .Importe_documento = 40D}, New List(Of Documento_Transaccion_BE.MovimientoBE))
+        Using F As New Retenciones
+            F.Show()
+            Terminado(DirectCast(Ctl(F, "BackgroundWorker1"), System.ComponentModel.BackgroundWorker))
+            Dim fila = DirectCast(Ctl(F, "GridControl1").DataSource, DataTable).Select("idtransaccion = " & doc.IdTransaccion)(0)
+            Assert.Equal("001-002-0000062", fila("documento_retencion"))
+            Assert.Equal(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion = @i", "@i", doc.IdTransaccion), fila("documento_venta"))
+        End Using
+    End Sub
+
+    ''' <summary>Reg. Doc. Ventas: a line of a saved document opens in its line dialog to be edited.</summary>
+    <Fact>
+    Public Sub LineaDeVentaGuardadaSeEdita()
+        Dim doc = VentaAlCredito(30D)
+        Dim cantidad As Object = Nothing
+        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = doc.IdTransaccion, .Codigo_documento = "001", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each d In Application.OpenForms.OfType(Of Tran_Documento_Venta_No_Registrado).ToList()
+                                       cantidad = d.BE.Cantidad
+                                       d.Close()
+                                   Next
+                               End Sub
+            F.Show()
+            Ctl(F, "gvDetalle").FocusedRowHandle = 0
+            t.Start()
+            F.editar()
+        End Using
+        Assert.Equal(1D, CDec(cantidad))
+    End Sub
+
 End Class
