@@ -65,7 +65,7 @@ namespace RabbitMQ
                 Detalles = new List<Pedidos_BE.DetalleBE>()
             };
             int secuencia = 0;
-            foreach (var l in o["line_items"] ?? new JArray())
+            foreach (var l in o["line_items"])
             {
                 decimal cantidad = Num(l["quantity"]), precio = Num(l["price"]), descuento = Num(l["total_discount"]);
                 decimal igv = (l["tax_lines"] ?? new JArray()).Sum(t => Num(t["price"]));

@@ -42,6 +42,15 @@ Module Pantalla
         Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = "Error").ToList()
     End Function
 
+    ''' <summary>Pumps the window's messages until the condition holds (the screens read on workers), at most a minute.</summary>
+    Sub Esperar(hecho As Func(Of Boolean))
+        Dim limite = Now.AddSeconds(60)
+        Do Until hecho() OrElse Now > limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
     ''' <summary>Pumps the messages until the screen's worker has ended and its RunWorkerCompleted has run: a screen closed with its worker
     ''' still running reports the end (an Error alert when it failed) into whichever later test pumps messages.</summary>
     Sub Terminado(trabajo As System.ComponentModel.BackgroundWorker)

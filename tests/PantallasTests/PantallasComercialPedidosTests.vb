@@ -11,14 +11,6 @@ Public Class PantallasComercialPedidosTests
         Entorno.Iniciar()
     End Sub
 
-    Private Shared Sub Esperar(pantalla As Form, hasta As Func(Of Boolean))
-        Dim limite = Now.AddSeconds(20)
-        While Not hasta() AndAlso Now < limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(50)
-        End While
-    End Sub
-
     ''' <summary>Opens the approved web order in FacturarPedidos, serves the quantities given (Nothing: what is offered) and invoices them.</summary>
     Private Shared Function Facturar(idpedido As Integer, ParamArray atender() As Object) As DataTable
         Using pantalla As New FacturarPedidos
@@ -28,7 +20,7 @@ Public Class PantallasComercialPedidosTests
             pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
             Ctl(pantalla, "gcPrincipal").DataSource = tb
             pantalla.verDetalle()
-            Esperar(pantalla, Function() Ctl(pantalla, "gvDetalle").RowCount > 0)
+            Esperar(Function() Ctl(pantalla, "gvDetalle").RowCount > 0)
             Dim det = DirectCast(pantalla.GetType().GetField("TBDet", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable).Copy()
             For i = 0 To atender.Length - 1
                 If atender(i) IsNot Nothing Then Ctl(pantalla, "gvDetalle").SetRowCellValue(i, "atender_ahora", atender(i))

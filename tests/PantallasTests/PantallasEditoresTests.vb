@@ -12,25 +12,18 @@ Public Class PantallasEditoresTests
         Entorno.Iniciar()
     End Sub
 
-    Private Shared Sub Esperar(pantalla As Form)
-        Dim trabajo = DirectCast(Ctl(pantalla, "BackgroundWorker1"), System.ComponentModel.BackgroundWorker), limite = Now.AddSeconds(60)
-        Do While trabajo.IsBusy AndAlso Now < limite
-            Application.DoEvents()
-        Loop
-    End Sub
-
     <Fact>
     Public Sub ProductosVendidosConsultaElRangoDeHorasElegido()
         Using pantalla As New ProductosVendidos
             pantalla.Show()
-            Esperar(pantalla)
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
             ' both items carry the value Nothing: the one clicked is the one chosen
             Dim rango = DirectCast(Ctl(pantalla, "rgOpcion"), Control).Controls(0).Controls.OfType(Of RadioButton)().Single(Function(r) r.Text = "Por rango hora")
             Assert.True(rango.Width >= TextRenderer.MeasureText(rango.Text, rango.Font).Width)   ' its caption in sight
             rango.PerformClick()
             Assert.True(DirectCast(Ctl(pantalla, "teHoraIni"), Control).Visible)
             pantalla.Buscar()
-            Esperar(pantalla)
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
             Assert.Equal(Format(Now.Hour - 1, "00"), CStr(pantalla.GetType().GetField("HoraIni", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla)))
         End Using
     End Sub
@@ -72,8 +65,7 @@ Public Class PantallasEditoresTests
                 ' the user opens the look-up of the new-item row, picks the responsible and clicks Grabar with the list still open
                 responsables.CurrentCell = responsables.Rows(0).Cells(0)
                 responsables.BeginEdit(True)
-                Dim limite = Now.AddSeconds(10)   ' the look-up shows once the grid has handled the edit's messages
-                Do : Application.DoEvents() : Loop Until grilla.Controls.OfType(Of Panel)().Any(Function(p) p.Visible) OrElse Now > limite
+                Esperar(Function() grilla.Controls.OfType(Of Panel)().Any(Function(p) p.Visible))   ' the look-up shows once the grid has handled the edit's messages
                 Dim lista = DirectCast(grilla.Controls.OfType(Of Panel)().Single(Function(p) p.Visible).Controls.OfType(Of DevExpress.XtraEditors.LookUpEdit)().Single().Inner, ComboBox)
                 lista.SelectedIndex = lista.Items.IndexOf("RESPONSABLE " & nombre)
                 DirectCast(Ctl(pantalla, "btnGrabar"), BarItem).PerformClick()
@@ -134,7 +126,7 @@ Public Class PantallasEditoresTests
         Try
             Using pantalla As New InventarioEdit
                 pantalla.Show()
-                Esperar(pantalla)
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
                 Ctl(pantalla, "busGeneral").Codigo = "1000100001"   ' scanned first: the count asks for the zone
                 Dim zonas As DevExpress.XtraEditors.LookUpEdit = Ctl(pantalla, "cboZona")
                 Dim lista = DirectCast(zonas.Inner, ComboBox)
@@ -159,7 +151,7 @@ Public Class PantallasEditoresTests
         TelviZo.BusinessLogic.TomaInventario_BL.Nuevo(BE)
         Using pantalla As New InventarioEdit With {.Id_Registro = BE.Codigo_Inventario, .Codigo_Almacen = 1}
             pantalla.Show()
-            Esperar(pantalla)
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
             Assert.Equal(zona, CStr(DirectCast(DirectCast(Ctl(pantalla, "GridControl1"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Rows(0)("zona")))
         End Using
     End Sub

@@ -10,15 +10,6 @@ Public Class PantallasITests
         Entorno.Iniciar()
     End Sub
 
-    ''' <summary>Pumps the window's messages until the condition holds (the screens read on workers).</summary>
-    Private Shared Sub Esperar(condicion As Func(Of Boolean))
-        Dim limite = Now.AddSeconds(60)
-        Do Until condicion() OrElse Now > limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     ''' <summary>An approved purchase order of today of the demo supplier, one line of 10 with 4 received; returns its id.</summary>
     Private Shared Function Orden() As Integer
         Dim id = CInt(Ejecutar("INSERT INTO compras_orden_cabecera (numero_orden, fecha_emision, idpersona, codigo_moneda, tipo_cambio, importe_total, flag_aprobado, codigo_estado) " &

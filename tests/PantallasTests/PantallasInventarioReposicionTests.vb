@@ -26,14 +26,6 @@ Public Class PantallasInventarioReposicionTests
             .Costo_Movimiento = Total, .Costo_MovimientoD = Total / 4}}}, Nothing, Nothing, Nothing, Nothing)
     End Function
 
-    Private Shared Sub Esperar(hecho As Func(Of Boolean))
-        Dim fin = Now.AddSeconds(60)
-        While Not hecho() AndAlso Now < fin
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-    End Sub
-
     ''' <summary>Del a date after the stock came in: the period opens with the balance before it, and the footer's I-S is the closing balance.</summary>
     <Fact>
     Public Sub KardexDelPeriodoEmpiezaEnElSaldoAnterior()
