@@ -426,8 +426,7 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (427, 'EditorFormularios', 425, 'EditorFormularios', 2, 20),
 (428, 'Fecha Pago', 425, 'Tran_Fecha', 3, 20),
 (429, 'ImportarGoogleDrive', 425, 'ImportarGoogleDrive', 4, 20),
-(430, 'Periodo', 425, 'Periodo', 5, 20),
-(431, 'Plantilla_bandeja', 425, 'Plantilla_bandeja', 6, 20);
+(430, 'Periodo', 425, 'Periodo', 5, 20);
 
 -- The lists from which the menu lets the user choose the record a screen works on (Principal.Elegir): kinds of
 -- search whose columns are named as the screen's properties they set. 9501: the physical counts (InventarioEdit),

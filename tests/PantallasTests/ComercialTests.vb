@@ -5,7 +5,7 @@ Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
 
 ''' <summary>Commercial and administration screens of issue 30 through their main action: sellers, customers' zone and
-''' delivery places, orders by type, the wholesale analysis by zone, dispatch guides' series, the interfaces list.</summary>
+''' delivery places, orders by type, the wholesale analysis by zone, dispatch guides' series, the interfaces and users lists.</summary>
 Public Class ComercialTests
 
     Public Sub New()
@@ -305,6 +305,18 @@ Public Class ComercialTests
             pantalla.Show()
             Dim primera = New Interfaces_BL().traerInterfacesPorId(Ctl(pantalla, "gvInterfaces").GetRowCellValue(0, "idinterfaces"))
             Assert.Equal(primera.Interfaces, Ctl(pantalla, "gvInterfaces").GetRowCellValue(0, "interface"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UsuariosListaLosUsuarios()
+        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
+        Using pantalla As New Man_Usuario
+            pantalla.Show()
+            Dim vista = Ctl(pantalla, "GridView2")
+            Dim usuarios = Enumerable.Range(0, vista.RowCount).Select(Function(i) CStr(vista.GetRowCellValue(i, "codigo_usuario"))).ToList()
+            Assert.Contains("ADMIN", usuarios)
+            Assert.Contains("VENTAS", usuarios)
         End Using
     End Sub
 

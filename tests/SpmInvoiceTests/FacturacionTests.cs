@@ -35,7 +35,8 @@ namespace SpmInvoiceTests
             DataSet ds = cargada.Copy();
             // Columns the text file does not carry; the program fills them from the database.
             DataRow cab = ds.Tables[0].Rows[0];
-            cab["Porc_Impuesto"] = 18m; cab["vcIGV"] = 18; cab["IMPORTE_ICBPER"] = 0m;
+            // vcIGV is the invoice's IGV amount (18% of its taxed 100.00), which GenerarPDF prints under IGV and GenerarXML writes as the tax amount.
+            cab["Porc_Impuesto"] = 18m; cab["vcIGV"] = Math.Round((double)cab["vcMontoGravado"] * 0.18, 2); cab["IMPORTE_ICBPER"] = 0m;
             cab["FlagTransferenciaGratuita"] = "N"; cab["formaPagoDias"] = "001";
             cab["MontoLetra"] = "CIENTO DIECIOCHO CON 00/100 SOLES";
             foreach (DataRow linea in ds.Tables[1].Rows) { linea["flag_inafecto"] = "N"; linea["FlagTransferenciaGratuitaD"] = "N"; }
@@ -146,6 +147,7 @@ namespace SpmInvoiceTests
             string texto = TextoDelPdf(pdf);
             Assert.Contains("(F001-123)", texto);
             Assert.Contains("(118.00)", texto);
+            Assert.Contains("(18.00)", texto);   // the IGV
         }
 
         [Fact]
