@@ -29,6 +29,15 @@ VALUES (2806, 'COLORES', 'COLORES', 'N', '01') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.caracteristica_item (iditem, idcaracteristica, item, abreviado, codigo_estado)
 VALUES (280601, 2806, 'ROJO', 'RJ', '01'), (280602, 2806, 'VERDE', 'VD', '01'), (280603, 2806, 'BLANCO', 'BL', '01')
 ON CONFLICT DO NOTHING;
+-- The characteristics that a new product needs in two of them: ProductoEdit_Exit's Modelo (identificador 'MODELOS') and
+-- Producto_PT_Edit_fenmedex's Grupo (cboCoordinado, 'COORDINADO'), with the sizes its sizes finder filters on ('TALLAS').
+INSERT INTO mb_demo.caracteristica (idcaracteristica, caracteristica, identificador, flag_planificacion, codigo_estado)
+VALUES (2807, 'MODELOS', 'MODELOS', 'N', '01'), (2808, 'COORDINADO', 'COORDINADO', 'N', '01'), (2809, 'TALLAS', 'TALLAS', 'N', '01') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.caracteristica_item (iditem, idcaracteristica, item, abreviado, codigo_estado)
+VALUES (280701, 2807, 'CLASICO', 'CL', '01'), (280702, 2807, 'SLIM', 'SL', '01'), (280703, 2807, 'OVERSIZE', 'OV', '01'),
+    (280801, 2808, 'BASICOS', 'BA', '01'), (280802, 2808, 'CASUAL', 'CA', '01'), (280803, 2808, 'FORMAL', 'FO', '01'),
+    (280901, 2809, 'S', 'S', '01'), (280902, 2809, 'M', 'M', '01'), (280903, 2809, 'L', 'L', '01'), (280904, 2809, 'XL', 'XL', '01')
+ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.familia_categoria (idcategoria, categoria, abreviado, secuencia_categoria, flag_categoria_comercial, idsegmento_sunat)
 VALUES (3, 'TELAS', '30', 30, 'N', 1), (4, 'HILADO', '40', 40, 'N', 1)
 ON CONFLICT DO NOTHING;

@@ -20,3 +20,106 @@ CREATE TABLE IF NOT EXISTS mb_demo.plantilla (
 );
 -- Queue trays (BandejaColas_BL/RabbitMQ_BL reuse torberio_queue.QUEUE_MQ of db/40_queue.sql): processing switch per machine.
 CREATE TABLE IF NOT EXISTS torberio_queue.cola_ejecucion (maquina varchar(100) PRIMARY KEY, estado varchar(1), fecha timestamp);
+-- The template that the seeded sales series print through (RptDocumentoVenta's layout as the report designer saves it): the
+-- Ecuador sale's Imprimir (Tran_Documento_Venta_Ecuador_Edit) and the mass printing write the series' archivo to a file and load it.
+INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
+SELECT 1, 'DOCUMENTO DE VENTA', $$<?xml version="1.0" encoding="utf-8"?>
+<XtraReport DataMember="" Landscape="false" DisplayName="Documento de venta">
+  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="180">
+    <Control Type="XRLabel" Name="lbTitulo" Text="Documento de venta" Visible="true" X="0" Y="0" Width="650" Height="20" />
+    <Control Type="XRLabel" Name="" Text="Nro documento:" Visible="true" X="0" Y="20" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_nro_documento" Text="" Visible="true" X="200" Y="20" Width="450" Height="20">
+      <Binding Property="Text" Member="nro_documento" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Fecha:" Visible="true" X="0" Y="40" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_fecha" Text="" Visible="true" X="200" Y="40" Width="450" Height="20">
+      <Binding Property="Text" Member="fecha" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Cliente:" Visible="true" X="0" Y="60" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_cliente" Text="" Visible="true" X="200" Y="60" Width="450" Height="20">
+      <Binding Property="Text" Member="cliente" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Cliente ruc:" Visible="true" X="0" Y="80" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_cliente_ruc" Text="" Visible="true" X="200" Y="80" Width="450" Height="20">
+      <Binding Property="Text" Member="cliente_ruc" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Cliente direccion:" Visible="true" X="0" Y="100" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_cliente_direccion" Text="" Visible="true" X="200" Y="100" Width="450" Height="20">
+      <Binding Property="Text" Member="cliente_direccion" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Forma pago:" Visible="true" X="0" Y="120" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_forma_pago" Text="" Visible="true" X="200" Y="120" Width="450" Height="20">
+      <Binding Property="Text" Member="forma_pago" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Simbolo moneda:" Visible="true" X="0" Y="140" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_simbolo_moneda" Text="" Visible="true" X="200" Y="140" Width="450" Height="20">
+      <Binding Property="Text" Member="simbolo_moneda" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Glosa:" Visible="true" X="0" Y="160" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_glosa" Text="" Visible="true" X="200" Y="160" Width="450" Height="20">
+      <Binding Property="Text" Member="glosa" Format="" Parameter="" />
+    </Control>
+  </Control>
+  <Control Type="PageHeaderBand" Name="PageHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="20">
+    <Control Type="XRTable" Name="tbTitulos" Text="" Visible="true" X="0" Y="0" Width="650" Height="20">
+      <Control Type="XRTableRow" Name="" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
+        <Control Type="XRTableCell" Name="" Text="Codigo producto" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
+        <Control Type="XRTableCell" Name="" Text="Descripcion" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
+        <Control Type="XRTableCell" Name="" Text="Unidad medida" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
+        <Control Type="XRTableCell" Name="" Text="Cantidad" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
+        <Control Type="XRTableCell" Name="" Text="Pu" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
+        <Control Type="XRTableCell" Name="" Text="Importe" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
+      </Control>
+    </Control>
+  </Control>
+  <Control Type="DetailBand" Name="Detail" Text="" Visible="true" X="0" Y="0" Width="0" Height="20">
+    <Control Type="XRTable" Name="tbDetalle" Text="" Visible="true" X="0" Y="0" Width="650" Height="20">
+      <Control Type="XRTableRow" Name="" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
+        <Control Type="XRTableCell" Name="cell_codigo_producto" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
+          <Binding Property="Text" Member="codigo_producto" Format="" Parameter="" />
+        </Control>
+        <Control Type="XRTableCell" Name="cell_descripcion" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
+          <Binding Property="Text" Member="descripcion" Format="" Parameter="" />
+        </Control>
+        <Control Type="XRTableCell" Name="cell_unidad_medida" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
+          <Binding Property="Text" Member="unidad_medida" Format="" Parameter="" />
+        </Control>
+        <Control Type="XRTableCell" Name="cell_cantidad" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
+          <Binding Property="Text" Member="cantidad" Format="" Parameter="" />
+        </Control>
+        <Control Type="XRTableCell" Name="cell_pu" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
+          <Binding Property="Text" Member="pu" Format="" Parameter="" />
+        </Control>
+        <Control Type="XRTableCell" Name="cell_importe" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
+          <Binding Property="Text" Member="importe" Format="" Parameter="" />
+        </Control>
+      </Control>
+    </Control>
+  </Control>
+  <Control Type="ReportFooterBand" Name="ReportFooter" Text="" Visible="true" X="0" Y="0" Width="0" Height="120">
+    <Control Type="XRLabel" Name="" Text="Total afecto:" Visible="true" X="0" Y="0" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_total_afecto" Text="" Visible="true" X="200" Y="0" Width="450" Height="20">
+      <Binding Property="Text" Member="total_afecto" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Total inafecto:" Visible="true" X="0" Y="20" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_total_inafecto" Text="" Visible="true" X="200" Y="20" Width="450" Height="20">
+      <Binding Property="Text" Member="total_inafecto" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Total igv:" Visible="true" X="0" Y="40" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_total_igv" Text="" Visible="true" X="200" Y="40" Width="450" Height="20">
+      <Binding Property="Text" Member="total_igv" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Total:" Visible="true" X="0" Y="60" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_total" Text="" Visible="true" X="200" Y="60" Width="450" Height="20">
+      <Binding Property="Text" Member="total" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Total letras:" Visible="true" X="0" Y="80" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_total_letras" Text="" Visible="true" X="200" Y="80" Width="450" Height="20">
+      <Binding Property="Text" Member="total_letras" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRPivotGrid" Name="pgVentas" Text="" Visible="true" X="0" Y="100" Width="650" Height="20" />
+  </Control>
+</XtraReport>$$, 'S'
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 1 AND plantilla = 'DOCUMENTO DE VENTA');
+UPDATE mb_demo.documento_serie SET idplantilla = (SELECT MIN(idplantilla) FROM mb_demo.plantilla WHERE idtipo = 1 AND plantilla = 'DOCUMENTO DE VENTA')
+WHERE codigo_documento IN ('001', '003') AND idplantilla = 0;

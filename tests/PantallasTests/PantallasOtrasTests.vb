@@ -103,6 +103,39 @@ Public Class PantallasOtrasTests
         End Try
     End Sub
 
+    ''' <summary>The product editors of Mestizo (ProductoEdit_Exit) and Fenmedex (Producto_PT_Edit_fenmedex) save a new product with an
+    ''' item of the characteristic their finder requires, Modelo (MODELOS) and Grupo (COORDINADO): those finders listed nothing (issue 69 item 4).</summary>
+    <Fact>
+    Public Sub EditoresDeOtrasCredencialesGrabanConElItemQueExigen()
+        Dim sufijo = (DateTime.Now.Ticks Mod 100000).ToString(), exit_ = "EX" & sufijo, fen = "FX" & sufijo
+        Dim primero = Function(identificador As String) Ejecutar("SELECT MIN(i.iditem) FROM caracteristica_item i JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica " &
+                                                                  "WHERE c.identificador = @i", "@i", identificador).ToString()
+        Try
+            Using pantalla As New ProductoEdit_Exit
+                pantalla.Show()
+                DatosDeTela(pantalla)
+                Ctl(pantalla, "cboModelo").Codigo = primero("MODELOS")
+                Ctl(pantalla, "txtGenerico").EditValue = exit_
+                pantalla.Grabar()
+            End Using
+            Using pantalla As New Producto_PT_Edit_fenmedex
+                pantalla.Id_Registro = ""
+                pantalla.Show()
+                DatosDeTela(pantalla)
+                Ctl(pantalla, "cboCoordinado").Codigo = primero("COORDINADO")
+                Ctl(pantalla, "txtPadre").EditValue = fen
+                Ctl(pantalla, "txtProducto").EditValue = "POLO FENMEDEX"
+                pantalla.Grabar()
+            End Using
+            Assert.Equal(primero("MODELOS"), Ejecutar("SELECT x.iditem FROM producto_caracteristica x JOIN caracteristica c ON c.idcaracteristica = x.idcaracteristica " &
+                                                      "WHERE x.codigo_producto = @c AND c.identificador = 'MODELOS'", "@c", exit_).ToString())
+            Assert.Equal("POLO FENMEDEX", Ejecutar("SELECT producto FROM producto WHERE codigo_producto = @c", "@c", fen))
+        Finally
+            BorrarTela(exit_)
+            BorrarTela(fen)
+        End Try
+    End Sub
+
     ''' <summary>A fabric's data in a fabric editor: TELAS, TEJIDO PLANO, JERSEY, unit 01, brand 1, season VERANO.</summary>
     Private Shared Sub DatosDeTela(pantalla As Form)
         For Each d In {("cbCategoria", CObj(3)), ("cbLinea", 1), ("cbSubLinea", 1), ("cbUnidadMedida", "01"), ("cbMarca", 1)}
@@ -173,16 +206,10 @@ Public Class PantallasOtrasTests
     End Sub
 
     ''' <summary>Ecuador's Reg. Doc. Ventas (Tran_Documento_Venta_Ecuador_Edit, credential mantenimientos_Ecuador): a sale saved on
-    ''' a warehouse reopens on it, and Imprimir previews its line through the template of the document's series (issue 62 item 3).</summary>
+    ''' a warehouse reopens on it, and Imprimir previews its line through the template of the document's series (issue 62 item 3), the
+    ''' template that the seeded series of the FACTURA holds (issue 69 item 3: it had none, and Imprimir stopped on DBNull to String).</summary>
     <Fact>
     Public Sub VentaDeEcuadorReabreEnSuAlmacenYSeImprime()
-        Dim layout = IO.Path.GetTempFileName()
-        Call New Reportes.Win.RptDocumentoVenta().SaveLayout(layout)
-        Dim plantilla = CInt(Ejecutar("INSERT INTO plantilla (idtipo, plantilla, archivo) VALUES (1, 'FACTURA E62', @a) RETURNING idplantilla", "@a", IO.File.ReadAllText(layout)))
-        Ejecutar("INSERT INTO documento (codigo_documento, documento, abreviado, flag_venta) VALUES ('E62', 'FACTURA E62', 'E62', 'S')")
-        Ejecutar("INSERT INTO documento_serie (codigo_documento, numero_serie, idsucursal, idempresa, idplantilla) VALUES ('E62', 1, 1, 1, @p)", "@p", plantilla)
-        Ejecutar("INSERT INTO sri_autorizacion (idempresa, codigo_documento, numero_serie, autorizacion, fecha_inicio, fecha_caducidad, numero_inicial, numero_final) " &
-                 "VALUES (1, 'E62', 1, 'AUT-E62', @i, @f, 1, 999)", "@i", Today.AddDays(-1), "@f", Today.AddDays(1))
         Dim id = 0
         Try
             Using t As New Timer With {.Interval = 200}
@@ -195,8 +222,8 @@ Public Class PantallasOtrasTests
                 Using pantalla As New Tran_Documento_Venta_Ecuador_Edit
                     pantalla.Id_Registro = 0
                     pantalla.Show()
-                    Ctl(pantalla, "busDocumento").Codigo = "E62"
-                    Ctl(pantalla, "cbReferencia").EditValue = "AUT-E62"
+                    Ctl(pantalla, "busDocumento").Codigo = "001"
+                    Ctl(pantalla, "cbReferencia").EditValue = CStr(Ejecutar("SELECT MIN(autorizacion) FROM sri_autorizacion WHERE codigo_documento = '001'"))
                     Ctl(pantalla, "busCliente").Codigo = "15"
                     Ctl(pantalla, "busAlmacen").Codigo = "1"
                     Ctl(pantalla, "cboVendedor").Codigo = "1"
@@ -225,10 +252,6 @@ Public Class PantallasOtrasTests
         Finally
             Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @i", "@i", id)
             Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @i", "@i", id)
-            Ejecutar("DELETE FROM sri_autorizacion WHERE codigo_documento = 'E62'")
-            Ejecutar("DELETE FROM documento_serie WHERE codigo_documento = 'E62'")
-            Ejecutar("DELETE FROM documento WHERE codigo_documento = 'E62'")
-            Ejecutar("DELETE FROM plantilla WHERE idplantilla = @p", "@p", plantilla)
         End Try
     End Sub
 
