@@ -83,19 +83,21 @@ Public Class Planeamiento_BL
     End Function
 
     ''' <summary>Adds every line of the table to the plan (the columns that plan_ba has). No lines (the new phase of a plan built
-    ''' by hand, PlanLista's Nueva Fase): the plan's next phase (or the one given) is opened, with no lines yet.</summary>
+    ''' by hand, PlanLista's Nueva Fase), or lines without a phase (a sheet imported there with no fase column): the plan's next
+    ''' phase (or the one given) is opened, and those lines go to it.</summary>
     Public Function CrearBA(ByVal TBDetalle As DataTable, ByVal IdPlan As Object, ByVal Fase As Object) As Boolean
-        If TBDetalle Is Nothing OrElse TBDetalle.Rows.Count = 0 Then
-            Dim siguiente = CInt(Val(If(Fase, 0)))
+        Dim siguiente = 0
+        If TBDetalle Is Nothing OrElse TBDetalle.Rows.Count = 0 OrElse Not TBDetalle.Columns.Contains("fase") OrElse TBDetalle.Select().Any(Function(r) Val(r("fase").ToString()) = 0) Then
+            siguiente = CInt(Val(If(Fase, 0)))
             If siguiente = 0 Then siguiente = CInt(Datos.Escalar("SELECT COALESCE(MAX(fase), 0) + 1 FROM (SELECT fase FROM plan_fase WHERE idplan = @p UNION " &
                                                                  "SELECT fase FROM plan_ba WHERE idplan = @p AND codigo_estado <> '05') f", "@p", CInt(Val(If(IdPlan, 0)))))
-            If CInt(Val(If(IdPlan, 0))) > 0 AndAlso siguiente <= 4 Then CambiarEstadoFase("01", CStr(IdPlan), CStr(siguiente), Nothing)
-            Return True
+            If CInt(Val(If(IdPlan, 0))) > 0 AndAlso siguiente <= 4 Then CambiarEstadoFase("01", CStr(IdPlan), CStr(siguiente), Nothing) Else siguiente = 0
         End If
+        If TBDetalle Is Nothing OrElse TBDetalle.Rows.Count = 0 Then Return True
         Using l As New Datos.Lote()
             For Each r As DataRow In TBDetalle.Rows
                 If r.RowState = DataRowState.Deleted Then Continue For
-                Insertar(l, r, CInt(Val(If(IdPlan, 0))))
+                Insertar(l, r, CInt(Val(If(IdPlan, 0))), siguiente)
             Next
             l.Confirmar()
         End Using
@@ -141,14 +143,15 @@ Public Class Planeamiento_BL
         Return lista
     End Function
 
-    Private Shared Sub Insertar(ByVal l As Datos.Lote, ByVal r As DataRow, ByVal IdPlan As Integer)
+    Private Shared Sub Insertar(ByVal l As Datos.Lote, ByVal r As DataRow, ByVal IdPlan As Integer, Optional ByVal Fase As Integer = 0)
         Dim nombres As New System.Collections.Generic.List(Of String)({"idplan"})
         Dim p As New System.Collections.Generic.List(Of Object)({"@idplan", IdPlan})
         For Each c In Columnas(l, r.Table)
-            ' An empty cell keeps the column's default (a new line's codigo_estado '01').
-            If c = "idplan_ba" OrElse c = "idplan" OrElse IsDBNull(r(c)) Then Continue For
+            ' An empty cell keeps the column's default (a new line's codigo_estado '01'); a line without a phase takes Fase.
+            If c = "idplan_ba" OrElse c = "idplan" OrElse IsDBNull(r(c)) OrElse (c = "fase" AndAlso Fase > 0 AndAlso Val(r(c).ToString()) = 0) Then Continue For
             nombres.Add(c) : p.Add("@" & c) : p.Add(r(c))
         Next
+        If Fase > 0 AndAlso Not nombres.Contains("fase") Then nombres.Add("fase") : p.Add("@fase") : p.Add(Fase)
         l.Ejecutar("INSERT INTO plan_ba (" & String.Join(", ", nombres) & ") VALUES (@" & String.Join(", @", nombres) & ")", p.ToArray())
     End Sub
 

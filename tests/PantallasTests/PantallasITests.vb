@@ -130,4 +130,29 @@ Public Class PantallasITests
         End Try
     End Sub
 
+    ''' <summary>Nueva Fase of a plan from a sheet with no fase column (PlanLista hands Planeamiento_BA the imported rows): Grabar puts
+    ''' the lines in the plan's new phase, which opens (issue 69 item 5: they went to phase 0 and no phase opened).</summary>
+    <Fact>
+    Public Sub PlaneamientoBADesdeExcelGrabaLasLineasEnLaFaseNueva()
+        Dim plan = CInt(Ejecutar("INSERT INTO plan (titulo, tipo_plan, codigo_estado) VALUES ('PLAN EXCEL', 'R', '01') RETURNING idplan"))
+        Dim hoja As New DataTable
+        hoja.Columns.Add("idplan_ba", GetType(Integer))
+        For Each c In {"codigo_padre", "unidades", "temporada", "idtemporada", "marca", "codigo_marca", "categoria", "idcategoria", "linea", "idlinea"}
+            hoja.Columns.Add(c)
+        Next
+        hoja.Rows.Add(2, "PADRE-XL", "15")
+        Try
+            Using pantalla As New Planeamiento_BA With {.IdPlan = plan, .EsEdicion = "N", .esImportacionDesdeExcel = "S", .tipoEdicion = "F", .Roles = "BRAND MANAGER BA", .TBDetalle = hoja}
+                pantalla.Show()
+                pantalla.Grabar()
+            End Using
+            Assert.Equal("1:01", Ejecutar("SELECT STRING_AGG(CAST(fase AS varchar) || ':' || codigo_estado, ',' ORDER BY fase) FROM plan_fase WHERE idplan = @p", "@p", plan))
+            Assert.Equal(15, CInt(Ejecutar("SELECT unidades FROM plan_ba WHERE idplan = @p AND fase = 1", "@p", plan)))
+        Finally
+            Ejecutar("DELETE FROM plan_fase WHERE idplan = @p", "@p", plan)
+            Ejecutar("DELETE FROM plan_ba WHERE idplan = @p", "@p", plan)
+            Ejecutar("DELETE FROM plan WHERE idplan = @p", "@p", plan)
+        End Try
+    End Sub
+
 End Class
