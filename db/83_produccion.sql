@@ -49,3 +49,7 @@ INSERT INTO mb_demo.interfaces (idinterfaces, interfaces, abreviado) VALUES (1, 
 SELECT setval(pg_get_serial_sequence('mb_demo.interfaces', 'idinterfaces'), 10);
 INSERT INTO mb_demo.fase_responsable (idfase, responsable) SELECT f.idfase, 'RESPONSABLE DE ' || f.fase FROM mb_demo.fase f
   WHERE f.idfase <= 4 AND NOT EXISTS (SELECT 1 FROM mb_demo.fase_responsable r WHERE r.idfase = f.idfase);
+-- The responsible people of each phase (Fases_BL): one person may be responsible in several phases.
+CREATE TABLE IF NOT EXISTS mb_demo.fase_responsable_detalle (idfase int NOT NULL, idresponsable int NOT NULL, PRIMARY KEY (idfase, idresponsable));
+INSERT INTO mb_demo.fase_responsable_detalle (idfase, idresponsable) SELECT r.idfase, r.idresponsable FROM mb_demo.fase_responsable r WHERE r.idfase > 0
+  ON CONFLICT DO NOTHING;

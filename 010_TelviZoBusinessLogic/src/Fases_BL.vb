@@ -1,4 +1,4 @@
-''' <summary>Production phases (fase), in their order, each with its responsible people (fase_responsable.idfase).</summary>
+''' <summary>Production phases (fase), in their order, each with its responsible people (fase_responsable_detalle: one person may be in several).</summary>
 Public Class Fases_BL
 
     Public Shared Function Listar_Todos() As DataTable
@@ -14,7 +14,8 @@ Public Class Fases_BL
 
     ''' <summary>Responsible people of the phase (idresponsable, responsable).</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal IdFase As Integer) As DataTable
-        Return Datos.Tabla("SELECT idresponsable, responsable FROM fase_responsable WHERE idfase = @f AND codigo_estado = '01' ORDER BY responsable", "@f", IdFase)
+        Return Datos.Tabla("SELECT r.idresponsable, r.responsable FROM fase_responsable r JOIN fase_responsable_detalle d ON d.idresponsable = r.idresponsable " &
+                           "WHERE d.idfase = @f AND r.codigo_estado = '01' ORDER BY r.responsable", "@f", IdFase)
     End Function
 
     Public Shared Function Obtener(ByVal IdFase As Integer) As Fases_BE
@@ -53,12 +54,13 @@ Public Class Fases_BL
         Return True
     End Function
 
-    ''' <summary>The phase keeps exactly the responsible people listed.</summary>
+    ''' <summary>The phase keeps exactly the responsible people listed; their other phases keep them too.</summary>
     Private Shared Sub Responsables(ByVal l As Datos.Lote, ByVal BE As Fases_BE)
         If BE.detalles Is Nothing Then Return
-        l.Ejecutar("UPDATE fase_responsable SET idfase = 0 WHERE idfase = @f", "@f", BE.IdFase)
+        l.Ejecutar("DELETE FROM fase_responsable_detalle WHERE idfase = @f", "@f", BE.IdFase)
         For Each d In BE.detalles
-            l.Ejecutar("UPDATE fase_responsable SET idfase = @f WHERE idresponsable = @r", "@f", BE.IdFase, "@r", d.idresponsable)
+            l.Ejecutar("INSERT INTO fase_responsable_detalle (idfase, idresponsable) SELECT @f, @r WHERE NOT EXISTS (SELECT 1 FROM fase_responsable_detalle " &
+                       "WHERE idfase = @f AND idresponsable = @r)", "@f", BE.IdFase, "@r", d.idresponsable)
         Next
     End Sub
 

@@ -208,10 +208,11 @@ Public Class PantallasDevExpressTests
         End Using
     End Sub
 
+    ''' <summary>A new phase saved with the responsible of another phase: both phases have it (issue 69 item 6: the old one lost it).</summary>
     <Fact>
     Public Sub UnaFaseNuevaSeGrabaConElResponsableDeSuFilaNueva()
         Dim nombre = "FASE DX " & (Now.Ticks Mod 1000000000)
-        Dim responsable = CInt(Ejecutar("SELECT MAX(idresponsable) FROM fase_responsable")), fase = Ejecutar("SELECT idfase FROM fase_responsable WHERE idresponsable = @r", "@r", responsable)
+        Dim responsable = CInt(Ejecutar("SELECT MAX(idresponsable) FROM fase_responsable_detalle WHERE idfase = 4"))
         Try
             Using pantalla As New Man_fase_Edit
                 pantalla.Id_Registro = 0
@@ -225,9 +226,11 @@ Public Class PantallasDevExpressTests
                 Application.DoEvents()
                 pantalla.Grabar()
             End Using
-            Assert.Equal(nombre, Ejecutar("SELECT f.fase FROM fase f JOIN fase_responsable r ON r.idfase = f.idfase WHERE r.idresponsable = @r", "@r", responsable))
+            Dim fases = CStr(Ejecutar("SELECT string_agg(f.fase, ',') FROM fase f JOIN fase_responsable_detalle d ON d.idfase = f.idfase WHERE d.idresponsable = @r", "@r", responsable)).Split(","c)
+            Assert.Contains(nombre, fases)
+            Assert.Contains("TERMINADO", fases)
         Finally
-            Ejecutar("UPDATE fase_responsable SET idfase = @f WHERE idresponsable = @r", "@f", fase, "@r", responsable)
+            Ejecutar("DELETE FROM fase_responsable_detalle WHERE idfase IN (SELECT idfase FROM fase WHERE fase = @n)", "@n", nombre)
             Ejecutar("DELETE FROM fase WHERE fase = @n", "@n", nombre)
         End Try
     End Sub

@@ -70,8 +70,9 @@ Public Class PantallasEditoresTests
                 lista.SelectedIndex = lista.Items.IndexOf("RESPONSABLE " & nombre)
                 DirectCast(Ctl(pantalla, "btnGrabar"), BarItem).PerformClick()
             End Using
-            Assert.Equal(nombre, Ejecutar("SELECT f.fase FROM fase_responsable r JOIN fase f ON f.idfase = r.idfase WHERE r.idresponsable = @r", "@r", id))
+            Assert.Equal(nombre, Ejecutar("SELECT f.fase FROM fase_responsable_detalle r JOIN fase f ON f.idfase = r.idfase WHERE r.idresponsable = @r", "@r", id))
         Finally
+            Ejecutar("DELETE FROM fase_responsable_detalle WHERE idresponsable = @r", "@r", id)
             Ejecutar("DELETE FROM fase WHERE fase = @f", "@f", nombre)
             Ejecutar("DELETE FROM fase_responsable WHERE idresponsable = @r", "@r", id)
         End Try
