@@ -82,12 +82,20 @@ Namespace Global.SPM
             Dim n = Function(v As Object) Format(CDec(If(IsDBNull(v) OrElse v Is Nothing, 0, v)), "0.00")
             Dim texto As New System.Text.StringBuilder()
             Dim i As Integer = 0
+            ' The header's discount (points, vouchers, the total's discount; the lines are stored before it) is carried by the lines, each its
+            ' share of their total, the last one the rest, in amount and tax: the generator writes no header allowance, so the lines add up to the header.
+            Dim bruto As Decimal = cab.Detalles.Sum(Function(x) x.Importe_Total)
+            Dim resto As Decimal = If(cab.Importe_Descuento = 0 OrElse bruto = 0, 0, bruto - cab.Importe_Total)
+            Dim restoIgv As Decimal = If(resto = 0, 0, cab.Detalles.Sum(Function(x) x.Importe_Impuesto) - cab.Importe_IGV)
+            Dim descuento As Decimal = resto, descuentoIgv As Decimal = restoIgv
             For Each d In cab.Detalles
                 i += 1
                 Dim f(58) As String
                 For k = 0 To 58 : f(k) = "" : Next
+                ' Every line starts with its mark: the loader skips a later line whose first field is blank.
+                f(0) = "G"
                 If i = 1 Then
-                    f(0) = "G" : f(1) = "1" : f(4) = ConfigurationManager.AppSettings("razon_social_pos") : f(5) = ConfigurationManager.AppSettings("cabecera_reporte_empresa")
+                    f(1) = "1" : f(4) = ConfigurationManager.AppSettings("razon_social_pos") : f(5) = ConfigurationManager.AppSettings("cabecera_reporte_empresa")
                     f(6) = ruc : f(7) = tipo : f(8) = numeroSunat : f(10) = identidad : f(11) = tipoIdentidad : f(12) = cab.Nombre
                     f(14) = "1001" : f(15) = n(cab.Importe_Total - cab.Importe_IGV - cab.Importe_Inafecto) : f(16) = "1002" : f(17) = n(cab.Importe_Inafecto)
                     f(19) = "0" : f(21) = "0" : f(22) = n(cab.Importe_Total) : f(25) = "PEN" : f(26) = "2.1" : f(27) = "2.0"
@@ -103,10 +111,14 @@ Namespace Global.SPM
                     End If
                 End If
                 Dim cantidad As Decimal = If(d.Cantidad = 0, 1, d.Cantidad)
+                Dim parte As Decimal = If(i = cab.Detalles.Count, resto, Math.Round(descuento * d.Importe_Total / If(bruto = 0, 1, bruto), 2))
+                Dim parteIgv As Decimal = If(i = cab.Detalles.Count, restoIgv, Math.Round(descuentoIgv * d.Importe_Total / If(bruto = 0, 1, bruto), 2))
+                resto -= parte : restoIgv -= parteIgv
+                Dim total As Decimal = d.Importe_Total - parte, igv As Decimal = d.Importe_Impuesto - parteIgv
                 f(28) = CStr(i) : f(29) = d.Codigo_Producto : f(30) = If(String.IsNullOrEmpty(d.Producto), d.Codigo_Producto, d.Producto) : f(31) = Format(d.Cantidad, "0.##")
-                f(32) = If(String.IsNullOrEmpty(d.Codigo_UniMed_SUNAT), "NIU", d.Codigo_UniMed_SUNAT) : f(33) = n((d.Importe_Total - d.Importe_Impuesto) / cantidad)
-                f(34) = n(d.Importe_Total - d.Importe_Impuesto) : f(35) = "01" : f(36) = n(d.Importe_Total) : f(37) = n(d.Importe_Impuesto) : f(38) = "0"
-                f(39) = "10" : f(40) = "1000" : f(41) = "IGV" : f(42) = "VAT" : f(44) = n(d.Descuento) : f(50) = "0" : f(54) = "0"
+                f(32) = If(String.IsNullOrEmpty(d.Codigo_UniMed_SUNAT), "NIU", d.Codigo_UniMed_SUNAT) : f(33) = n((total - igv) / cantidad)
+                f(34) = n(total - igv) : f(35) = "01" : f(36) = n(total) : f(37) = n(igv) : f(38) = "0"
+                f(39) = "10" : f(40) = "1000" : f(41) = "IGV" : f(42) = "VAT" : f(44) = n(d.Descuento + parte) : f(50) = "0" : f(54) = "0"
                 texto.AppendLine(String.Join("|", f).Replace(vbCr, " ").Replace(vbLf, " "))
             Next
             If i = 0 Then Return Nothing

@@ -36,6 +36,27 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(resumen, doc.GetElementsByTagName("DigestValue", "http://www.w3.org/2000/09/xmldsig#")(0).InnerText)
     End Sub
 
+    ''' <summary>The signed XML of a two-line sale paid partly with points (a header discount of 10.00 on 238.90, as Grabar_Documento_Venta
+    ''' saves it) carries both lines, with the discount shared among them: their values add up to the header's LineExtensionAmount.</summary>
+    <Fact>
+    Public Sub Xml_de_venta_con_descuento_de_cabecera_lleva_sus_lineas_netas()
+        Dim BE = Venta.Nueva(149, Today, "0001", Venta.Pago("001", "01", 228.9D))
+        BE.Detalles.Add(New Documento_Caja_BE.DetalleBE With {.Secuencia = 2, .Codigo_Producto = Venta.Producto, .Cantidad = 1, .Precio_Unitario = 89.9D,
+            .Importe_Total = 89.9D, .Importe_Impuesto = 13.71D, .Importe_SubTotal = 76.19D, .flag_inafecto = "N"})
+        BE.Importe_Total = 228.9D : BE.Importe_Impuesto = 34.92D : BE.Importe_SubTotal = 193.98D : BE.Importe_ACuenta = 228.9D : BE.Importe_Descuento = 10
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+        Assert.NotEqual("", New SPM.ImprimirTicket().getValorResumen(id))
+        Dim xml = Path.Combine(ConfigurationManager.AppSettings("XML"), ConfigurationManager.AppSettings("ruc_empresa") & "-03-B" & Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento & ".XML")
+        Dim doc As New System.Xml.XmlDocument
+        doc.Load(xml)
+        Dim cac = "urn:oasis:names:specification:ubl:schema:xsd:CommonAggregateComponents-2"
+        Dim lineas = doc.GetElementsByTagName("InvoiceLine", cac).Cast(Of System.Xml.XmlElement)().ToList()
+        Assert.Equal(2, lineas.Count)
+        Dim valor = Function(e As System.Xml.XmlElement) CDec(Val(e.GetElementsByTagName("LineExtensionAmount", "urn:oasis:names:specification:ubl:schema:xsd:CommonBasicComponents-2")(0).InnerText))
+        Assert.Equal(193.98D, valor(doc.GetElementsByTagName("LegalMonetaryTotal", cac)(0)))
+        Assert.Equal(193.98D, lineas.Sum(valor))
+    End Sub
+
     ''' <summary>The quick sale's customer dialog (Man_Cliente_Edit at the height of 340 that VentaRapidaRetail.Cliente gives it): the
     ''' e-mail that its Grabar asks for stays in sight above the bar.</summary>
     <Fact>
@@ -56,6 +77,21 @@ Public Class PantallasPuntoVentaTests
                 .Tabla_FPV = TelviZo.BusinessLogic.DocumentoVenta_BL.Listar_Todos_Movimientos(0, Date.MinValue, Date.MinValue)}
             pantalla.Show()
             Assert.True(CType(Ctl(pantalla, "btnGiftCard"), Control).Enabled)
+        End Using
+    End Sub
+
+    ''' <summary>The quick sale's payment dialog given the total of two lines with the 15% agreement (203.065, which the sale stores as 203.07)
+    ''' and paid 210 in cash: the change line it keeps for movimiento_caja_venta is 6.93, so the cash kept nets to the document.</summary>
+    <Fact>
+    Public Sub Cobro_de_venta_rapida_da_el_vuelto_del_total_del_documento()
+        Using pantalla As New VentaRapidaRetailFormaPago With {.Cambiar_FPV = True, .Flag_Venta_Rapida = True, .S_Total = 203.065D,
+                .Tabla_FPV = TelviZo.BusinessLogic.DocumentoVenta_BL.Listar_Todos_Movimientos(0, Date.MinValue, Date.MinValue)}
+            pantalla.Show()
+            pantalla.EfectivoSoles_Actualizar(210)
+            pantalla.Validar_Panel_Cobranza()
+            pantalla.Imprimir()
+            Assert.Equal(-6.93D, CDec(pantalla.Tabla_FPV.Select("codigo_forma_pagoventa = '000'").Single()("importe_total")))
+            Assert.Equal(203.07D, pantalla.P_Efectivo - pantalla.SCambio)
         End Using
     End Sub
 
