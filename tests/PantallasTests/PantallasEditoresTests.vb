@@ -22,6 +22,11 @@ Public Class PantallasEditoresTests
             Assert.True(rango.Width >= TextRenderer.MeasureText(rango.Text, rango.Font).Width)   ' its caption in sight
             rango.PerformClick()
             Assert.True(DirectCast(Ctl(pantalla, "teHoraIni"), Control).Visible)
+            ' the arrow keys move the choice as clicks do
+            For Each tecla In {Keys.Left, Keys.Right}
+                rango.PreProcessMessage(Message.Create(rango.Handle, &H100, New IntPtr(tecla), IntPtr.Zero))
+                Assert.Equal(tecla = Keys.Right, DirectCast(Ctl(pantalla, "teHoraIni"), Control).Visible)
+            Next
             pantalla.Buscar()
             Terminado(Ctl(pantalla, "BackgroundWorker1"))
             Assert.Equal(Format(Now.Hour - 1, "00"), CStr(pantalla.GetType().GetField("HoraIni", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla)))
@@ -105,6 +110,33 @@ Public Class PantallasEditoresTests
                 Assert.True(grupos.Focused)
             End Using
         Finally
+            ConfigurationManager.AppSettings.Set("usuario_id", usuario)
+            General.TB_Acceso = Nothing
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElAtajoDeExportarQueFallaMuestraElErrorTambienTrasUnMensaje()
+        Dim usuario = ConfigurationManager.AppSettings("usuario_id")
+        ConfigurationManager.AppSettings.Set("usuario_id", "ADMIN")   ' who may export groups
+        General.TB_Acceso = Nothing
+        Dim errores As New List(Of Exception)
+        Dim mostrar As Threading.ThreadExceptionEventHandler = Sub(s, e) errores.Add(e.Exception)
+        AddHandler Application.ThreadException, mostrar   ' as the program's start shows them
+        Try
+            Using lista As New Man_Erp_Grupo
+                lista.Show()
+                Application.DoEvents()
+                Dim grupos = DirectCast(Ctl(lista, "GridControl1"), Control).Controls.OfType(Of DataGridView)().Single()
+                ' F4 on the list, then as Mono hands it over after a plain MessageBox closed: to no window. Exportar writes the sheet
+                ' and Process.Start refuses it here; the exception ended the program from the bar's key filter.
+                For Each ventana In {grupos.Handle, IntPtr.Zero}
+                    Assert.True(Application.FilterMessage(Message.Create(ventana, &H100, New IntPtr(Keys.F4), IntPtr.Zero)))
+                Next
+                Assert.Equal(2, errores.OfType(Of System.ComponentModel.Win32Exception)().Count())
+            End Using
+        Finally
+            RemoveHandler Application.ThreadException, mostrar
             ConfigurationManager.AppSettings.Set("usuario_id", usuario)
             General.TB_Acceso = Nothing
         End Try

@@ -43,7 +43,7 @@ namespace DevExpress.XtraBars.Alerter
             }
         }
 
-        sealed class AlertForm : Form
+        internal sealed class AlertForm : Form
         {
             readonly Timer timer = new Timer(), hover = new Timer();
             readonly string hotText;

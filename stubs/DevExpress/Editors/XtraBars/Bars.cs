@@ -588,7 +588,9 @@ namespace DevExpress.XtraBars
             foreach (var item in Items)
             {
                 if (!item.ItemShortcut.IsExist || item.ItemShortcut.Key != keyData || !item.Enabled || !item.IsVisible) continue;
-                item.PerformClick();
+                // Mono runs message filters outside the window procedure, which hands a handler's exception to
+                // Application.ThreadException (as a click's does); unhandled here it ended the program.
+                try { item.PerformClick(); } catch (Exception ex) { Application.OnThreadException(ex); }
                 return true;
             }
             return false;
@@ -619,7 +621,7 @@ namespace DevExpress.XtraBars
             {
                 const int WM_KEYDOWN = 0x100, WM_SYSKEYDOWN = 0x104;
                 if (m.Msg != WM_KEYDOWN && m.Msg != WM_SYSKEYDOWN) return false;
-                var focused = Control.FromChildHandle(m.HWnd);
+                var focused = m.HWnd == IntPtr.Zero ? GiveKeyboardBack() : Control.FromChildHandle(m.HWnd);
                 if (focused is ComboBox cb && cb.DroppedDown) return false; // keys of an open list stay with it
                 var target = focused?.FindForm() ?? System.Windows.Forms.Form.ActiveForm;
                 if (target == null) return false;
@@ -634,6 +636,18 @@ namespace DevExpress.XtraBars
                         if ((bm.form == f || bm.form.FindForm() == f) && bm.form.Visible && bm.ProcessShortcut(key)) return true;
                 }
                 return false;
+            }
+
+            /// <summary>Under Mono a plain MessageBox that closes leaves the keyboard with no window (no window manager hands it
+            /// back, as an XtraForm dialog does itself) and its keys came here for none: the form in front takes it back, on the
+            /// control that had it there.</summary>
+            static Control GiveKeyboardBack()
+            {
+                var front = Application.OpenForms.Cast<Form>().LastOrDefault(f => f.TopLevel && f.Visible && f.Enabled && !(f is Alerter.AlertControl.AlertForm));
+                Control c = front?.ActiveMdiChild ?? front;
+                while (c is ContainerControl cc && cc.ActiveControl != null) c = cc.ActiveControl;
+                c?.Focus();
+                return c;
             }
         }
 

@@ -121,6 +121,17 @@ namespace DevExpress.XtraEditors
                 buttons[i].SetBounds(left[i % cols], (i / cols) * h + Math.Max(0, (h - itemH) / 2), Math.Max(20, need[i % cols] + share) - 1, Math.Min(h, itemH));
         }
 
+        /// <summary>The arrow keys pick the next or previous item, as in the editor it stands in for: Mono moves the focus only
+        /// among tab stops, which in a group of radio buttons is the checked one alone, and the choice stayed.</summary>
+        protected override bool ProcessDialogKey(Keys keyData)
+        {
+            int step = keyData == Keys.Right || keyData == Keys.Down ? 1 : keyData == Keys.Left || keyData == Keys.Up ? -1 : 0;
+            if (step == 0) return base.ProcessDialogKey(keyData);
+            for (int i = SelectedIndex + step; i >= 0 && i < buttons.Count; i += step)
+                if (buttons[i].Enabled) { buttons[i].Focus(); SelectedIndex = i; break; }
+            return true;
+        }
+
         protected override void ShowValue(object value)
         {
             int idx = SelectedIndex;
