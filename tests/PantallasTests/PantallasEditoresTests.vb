@@ -133,6 +133,7 @@ Public Class PantallasEditoresTests
                 For Each ventana In {grupos.Handle, IntPtr.Zero}
                     Assert.True(Application.FilterMessage(Message.Create(ventana, &H100, New IntPtr(Keys.F4), IntPtr.Zero)))
                 Next
+                Application.DoEvents()   ' the second key, given again to the list
                 Assert.Equal(2, errores.OfType(Of System.ComponentModel.Win32Exception)().Count())
             End Using
         Finally

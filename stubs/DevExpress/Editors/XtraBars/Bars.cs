@@ -621,7 +621,8 @@ namespace DevExpress.XtraBars
             {
                 const int WM_KEYDOWN = 0x100, WM_SYSKEYDOWN = 0x104;
                 if (m.Msg != WM_KEYDOWN && m.Msg != WM_SYSKEYDOWN) return false;
-                var focused = m.HWnd == IntPtr.Zero ? GiveKeyboardBack() : Control.FromChildHandle(m.HWnd);
+                if (m.HWnd == IntPtr.Zero) return GiveKeyboardBack(m);
+                var focused = Control.FromChildHandle(m.HWnd);
                 if (focused is ComboBox cb && cb.DroppedDown) return false; // keys of an open list stay with it
                 var target = focused?.FindForm() ?? System.Windows.Forms.Form.ActiveForm;
                 if (target == null) return false;
@@ -640,15 +641,21 @@ namespace DevExpress.XtraBars
 
             /// <summary>Under Mono a plain MessageBox that closes leaves the keyboard with no window (no window manager hands it
             /// back, as an XtraForm dialog does itself) and its keys came here for none: the form in front takes it back, on the
-            /// control that had it there.</summary>
-            static Control GiveKeyboardBack()
+            /// control that had it there, and the key goes to that control.</summary>
+            static bool GiveKeyboardBack(Message m)
             {
                 var front = Application.OpenForms.Cast<Form>().LastOrDefault(f => f.TopLevel && f.Visible && f.Enabled && !(f is Alerter.AlertControl.AlertForm));
                 Control c = front?.ActiveMdiChild ?? front;
                 while (c is ContainerControl cc && cc.ActiveControl != null) c = cc.ActiveControl;
-                c?.Focus();
-                return c;
+                if (c == null || PostMessage == null) return false;
+                c.Focus();
+                PostMessage.Invoke(null, new object[] { c.Handle, Enum.ToObject(PostMessage.GetParameters()[1].ParameterType, m.Msg), m.WParam, m.LParam });
+                return true;
             }
+
+            static readonly System.Reflection.MethodInfo PostMessage = typeof(Form).Assembly.GetType("System.Windows.Forms.XplatUI")?
+                .GetMethods(System.Reflection.BindingFlags.Static | System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Public)
+                .FirstOrDefault(x => x.Name == "PostMessage" && x.GetParameters().Length == 4);
         }
 
         /// <summary>The status bar lies at the bottom of the form whatever side its DockStyle names.</summary>
