@@ -205,6 +205,8 @@ Partial Class VentaRapidaRetailEdit
         Me.deFecha.Size = New System.Drawing.Size(240, 22)
         Me.cbCaja.Location = New System.Drawing.Point(12, 190)
         Me.cbCaja.Name = "cbCaja"
+        Me.cbCaja.Properties.DisplayMember = "descripcion"
+        Me.cbCaja.Properties.ValueMember = "indice"
         Me.cbCaja.Size = New System.Drawing.Size(240, 22)
         Me.txtNroCorrelativo_TouchPanel.Location = New System.Drawing.Point(272, 190)
         Me.txtNroCorrelativo_TouchPanel.Name = "txtNroCorrelativo_TouchPanel"

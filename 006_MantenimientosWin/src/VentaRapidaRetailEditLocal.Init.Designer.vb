@@ -232,6 +232,8 @@ Partial Class VentaRapidaRetailEditLocal
         Me.lbCaja.Text = "Caja :"
         Me.cbCaja.Location = New System.Drawing.Point(220, 66)
         Me.cbCaja.Name = "cbCaja"
+        Me.cbCaja.Properties.DisplayMember = "descripcion"
+        Me.cbCaja.Properties.ValueMember = "indice"
         Me.cbCaja.Size = New System.Drawing.Size(150, 22)
         Me.LabelControl12.Location = New System.Drawing.Point(380, 69)
         Me.LabelControl12.Name = "LabelControl12"

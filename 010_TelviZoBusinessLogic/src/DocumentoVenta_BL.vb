@@ -5,6 +5,8 @@
 ''' codigo_movimiento_caja, the number the screens handle, is the document's idtransaccion.</summary>
 Public Class DocumentoVenta_BL
 
+    ''' <summary>The header as the sale screens read it, with the seller's name and the date of the document referred to (a credit note's sale;
+    ''' the document's own when it refers to none), which the edit screens take as a date.</summary>
     Friend Const Cabecera As String = "SELECT * FROM (SELECT c.idtransaccion, c.codigo_movimiento_caja, c.idempresa, c.idsucursal, c.idalmacen, c.codigo_documento, d.documento AS nombre_documento, " &
         "c.numero_serie, c.numero_documento, c.documento, c.fecha_documento, c.fecha_documento AS fecha, c.fecha_creacion, c.fecha_cancelacion, c.tipo_auxiliar, c.idpersona, c.idpersona AS codigo_auxiliar, " &
         "c.nombre, c.nombre AS descripcion_auxiliar, c.identidad, c.identidad AS identidad_auxiliar, c.tipo_identidad_sunat, c.direccion_entrega, c.codigo_moneda, c.tipo_cambio, " &
@@ -13,7 +15,9 @@ Public Class DocumentoVenta_BL
         "c.codigo_cajero_venta, c.motivo_anulacion, c.codigo_documento_ref, c.documento_ref, c.idtransaccion_referencia, c.codigo_movimiento_caja_ref, c.flag_docmanual, " &
         "c.flag_pos, c.flag_notacredito, c.tipo_notacredito, c.flag_venta_personal, c.flag_venta_credito, c.flag_enviado, c.flag_dscto_precio, c.codigo_movimiento_sep, c.idcanal, " &
         "c.idpromocion, c.puntos_ganados, c.tipo_venta AS tipoventa, c.referencia, c.idmotivo_manual, c.motivo_sunat, c.tipo_cambio_venta, c.usuario_creacion, c.idauditoria, " &
-        "c.idsucursal AS sucursal_origen, (SELECT s.flag_matricial FROM m_sucursales s WHERE s.idsucursal = c.idsucursal) AS flag_matricial " &
+        "c.idsucursal AS sucursal_origen, (SELECT s.flag_matricial FROM m_sucursales s WHERE s.idsucursal = c.idsucursal) AS flag_matricial, c.porcentaje_descuento AS porc_descuento, " &
+        "COALESCE((SELECT v.vendedor FROM vendedor v WHERE v.codigo_vendedor = c.idvendedor), '') AS nombre_vendedor, " &
+        "COALESCE((SELECT r.fecha_documento FROM cabecera_documento r WHERE r.idtransaccion = COALESCE(NULLIF(c.codigo_movimiento_caja_ref, 0), c.idtransaccion_referencia)), c.fecha_documento) AS documento_ref_fecha " &
         "FROM cabecera_documento c LEFT JOIN documento d ON d.codigo_documento = c.codigo_documento) c"
 
     Friend Const Lineas As String = "SELECT d.idtransaccion, d.secuencia, d.codigo_producto, COALESCE(p.producto, d.producto) AS producto, COALESCE(p.producto, d.producto) AS descripcion, p.codigo_unimed, p.codigo_marca, " &
@@ -148,6 +152,10 @@ Public Class DocumentoVenta_BL
         End Using
         If BE_Kardex IsNot Nothing AndAlso BE_Kardex.Detalles IsNot Nothing AndAlso BE_Kardex.Detalles.Count > 0 Then
             BE_Kardex.Idtransaccion = id
+            ' the screens give each line the product's unit cost (the picker's costo_unitario, a credit note the sold line's); the kardex keeps the line's total
+            For Each d In BE_Kardex.Detalles
+                d.Costo_Movimiento *= d.Cantidad : d.Costo_MovimientoD *= d.Cantidad
+            Next
             Dim idk = Kardex_BL.Nuevo(BE_Kardex, Nothing, Nothing, Nothing, Nothing)
             If idk > 0 Then Datos.Ejecutar("UPDATE kardex SET idtransaccion = @id WHERE idkardex = @k", "@id", id, "@k", idk)
         End If

@@ -295,6 +295,64 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>The quick sale costs a line at the product's unit cost (the finder's costo_unitario, the average of its entries; it gave the
+    ''' newest kardex line's costo_movimiento, a line's total).</summary>
+    <Fact>
+    Public Sub Venta_rapida_toma_el_costo_unitario_del_producto()
+        Dim producto = "PC" & (Now.Ticks Mod 100000000).ToString
+        Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_categoria, codigo_linea, precio, codigo_estado) VALUES (@c, 'PRODUCTO COSTEADO', '01', 1, 1, 50, '01')", "@c", producto)
+        For Each entrada In {New Decimal() {4, 40}, New Decimal() {2, 30}}
+            TelviZo.BusinessLogic.Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 1, .Codigo_Documento = "007", .Fecha = Now.AddMinutes(-1),
+                .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = producto, .Cantidad = entrada(0), .Costo_Movimiento = entrada(1)}})}, Nothing, Nothing, Nothing, Nothing)
+        Next
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+                Ctl(pantalla, "busGeneral").Codigo = producto
+                Dim linea = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & producto & "'").Single()
+                Assert.Equal(11.666667D, CDec(linea("costo_movimiento")))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM detalle_kardex WHERE codigo_producto = @c", "@c", producto)
+            Ejecutar("DELETE FROM almacen_saldo WHERE codigo_producto = @c", "@c", producto)
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", producto)
+        End Try
+    End Sub
+
+    ''' <summary>A saved quick sale of two lines opens again in its edit screens (VentaRapidaRetailEditLocal as menu row 95 opens it,
+    ''' VentaRapidaRetailEdit as Contabilizar Ventas does) with its lines, total and cash box, and its credit note's ticket gives the sale's
+    ''' date as Fecha Ref: the header gave no documento_Ref_fecha, so Cargar stopped before the lines, and the cash box showed no name.</summary>
+    <Fact>
+    Public Sub Venta_rapida_grabada_se_abre_con_sus_lineas_y_su_caja()
+        Dim fecha = Today.AddDays(-3)
+        Dim BE = Venta.Nueva(118, fecha, "0001", Venta.Pago("001", "01", 177))
+        BE.Detalles.Add(New Documento_Caja_BE.DetalleBE With {.Secuencia = 2, .Codigo_Producto = "1000100002", .Cantidad = 1, .Precio_Unitario = 59, .Importe_Total = 59,
+            .Importe_Impuesto = 9, .Importe_SubTotal = 50, .flag_inafecto = "N"})
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+        Dim nota = Venta.Nueva(-59, Today, "0001")
+        nota.Codigo_Documento = "07" : nota.Flag_notacredito = "S" : nota.Idtransaccion_referencia = id
+        nota.Documento_Ref = TelviZo.BusinessLogic.DocumentoVenta_BL.ObtenerCabecera(id, "").Documento
+        Dim idNota = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
+        Dim antes = Errores()
+        For Each pantalla As Form In {New VentaRapidaRetailEditLocal With {.Codigo_Movimiento_Caja = id, .Codigo_documento = "03"},
+                                      New VentaRapidaRetailEdit With {.Codigo_Movimiento_Caja = id, .Codigo_documento = "03"}}
+            Using pantalla
+                pantalla.Show()
+                Assert.Equal(2, CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Count)
+                Assert.Equal(177D, CDec(pantalla.GetType().GetField("S_Total", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pantalla)))
+                Assert.Equal("CAJA 1 TIENDA DEMO", Ctl(pantalla, "cbCaja").Text)
+            End Using
+        Next
+        Using pantalla As New VentaRapidaRetailEdit With {.Codigo_Movimiento_Caja = idNota, .Codigo_documento = "07"}
+            pantalla.Show()
+            pantalla.Imprimir_Ticket_NC(CStr(idNota), False)
+        End Using
+        Assert.Empty(Errores().Except(antes))
+        Dim ticket = New DirectoryInfo(ConfigurationManager.AppSettings("ruta_impresion_pos")).GetFiles("*.txt").OrderBy(Function(f) f.LastWriteTime).Last()
+        Assert.Contains("Fecha Ref : " & fecha.ToString("dd/MM/yyyy"), File.ReadAllText(ticket.FullName))
+    End Sub
+
     ''' <summary>The quick sale's ticket (VentaRapidaRetail.Imprimir_Ticket in the electronic demo store) carries the sale's own number, the one
     ''' its XML and the database give, not the document kind's abbreviation.</summary>
     <Fact>

@@ -43,6 +43,19 @@ Public Class DocumentoVentaTests
         Assert.Equal(40D, CDec(VentasBI_BL.DMVentas(Today, Today, Nothing, 0, Nothing).Select("idtransaccion=" & id)(0)("costo_venta2_q")))
     End Sub
 
+    ''' <summary>The sale's stock exit (Grabar_Kardex gives each line the product's unit cost from the picker) values each line at that unit cost
+    ''' times the quantity sold, costo_movimiento being a line's total (it stored the unit cost as the total).</summary>
+    <Fact>
+    Public Sub Salida_de_la_venta_costea_la_linea_por_la_cantidad_vendida()
+        Dim kardex As New Kardex_BE With {.IdAlmacen = 1, .Fecha = Today, .Codigo_Documento = "PS", .Codigo_Moneda = "01", .IdMovimiento = 2,
+            .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Secuencia = 1, .Fecha = Today, .Codigo_Producto = Venta.Producto, .Cantidad = 3,
+                .Costo_Movimiento = 10, .Costo_MovimientoD = 2.5D, .flag_consignacion = ""}}}
+        Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), kardex, Nothing)
+        Dim linea = Kardex_BL.traerDetallePorDocVenta(id).Rows(0)
+        Assert.Equal(30D, CDec(linea("costo_movimiento")))
+        Assert.Equal(7.5D, CDec(linea("costo_movimientod")))
+    End Sub
+
     <Fact>
     Public Sub Documento_sin_serie_no_se_graba()
         Dim BE = Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10))
