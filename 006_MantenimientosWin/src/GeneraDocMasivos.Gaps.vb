@@ -44,12 +44,13 @@ Partial Public Class GeneraDocMasivos
             ' Works out each line's discount and net importe and writes them back into the row,
             ' because the detail loop below reads them. For example, 2 units at 50 with 10%
             ' discount gives descuento 10 and importe 90. Exempt lines (flag_inafecto "S") add to
-            ' total_inafecto, not to subtotal.
+            ' total_inafecto, not to subtotal. The price is the order's (precio_unitario), which holds
+            ' IGV when flag_precio_imponible is "N"; precio_publico is that price less IGV.
             For Each fila As DataRow In TBDet.Select("atender_ahora>0")
 
                 Dim ima As Decimal = 0
                 Dim desc As Decimal = 0
-                ima = (fila("atender_ahora") * fila("precio_publico"))
+                ima = (fila("atender_ahora") * fila("precio_unitario"))
                 desc = (ima * (fila("porcentaje_descuento") / 100))
                 fila("descuento") = desc
                 ima = ima - desc
@@ -208,7 +209,7 @@ Partial Public Class GeneraDocMasivos
                 Detalle.Codigo_Producto = Trim(fila("codigo_producto"))
                 Detalle.Producto = Trim(fila("producto"))
                 Detalle.Cantidad = Format(fila("atender_ahora"), "n4")
-                Detalle.Precio_Unitario = IIf(IsDBNull(fila("precio_publico")) = True, 0, fila("precio_publico"))
+                Detalle.Precio_Unitario = IIf(IsDBNull(fila("precio_unitario")) = True, 0, fila("precio_unitario"))
                 Detalle.Porc_Descuento = IIf(IsDBNull(fila("porcentaje_descuento")) = True, 0, fila("porcentaje_descuento"))
                 Detalle.Codigo_UniMed = Trim(fila("codigo_unimed"))
                 Detalle.Codigo_UniMed_SUNAT = Trim(fila("codigo_sunat"))
@@ -248,15 +249,15 @@ Partial Public Class GeneraDocMasivos
 
                         ' For order type 7 the subtotal is taken from the rounded total and tax is
                         ' the remainder, so subtotal plus tax equals the total. In the other
-                        ' branch, tax is computed from the already-rounded subtotal.
+                        ' branch the subtotal is rounded and tax is the rest of the rounded total.
                         If idpedido_tipo = 7 Then
                             Detalle.Importe_Total = Format(fila("importe"), "n")
                             Detalle.Importe_SubTotal = Detalle.Importe_Total / (1 + (IGV / 100))
                             Detalle.Importe_Impuesto = Detalle.Importe_Total - Detalle.Importe_SubTotal
                         Else
                             Detalle.Importe_SubTotal = Format(fila("importe") / (1 + (IGV / 100)), "n")
-                            Detalle.Importe_Impuesto = Detalle.Importe_SubTotal * IGV / 100
                             Detalle.Importe_Total = Format(fila("importe"), "n")
+                            Detalle.Importe_Impuesto = Detalle.Importe_Total - Detalle.Importe_SubTotal
                         End If
 
                     Else
@@ -611,7 +612,7 @@ Partial Public Class GeneraDocMasivos
 
             ' For each line, 2 units at 50 with a 10% discount give 100, a discount of 10 and an
             ' importe of 90. Both values are written back to the row.
-            impDet = ROW.Item("atender_ahora") * ROW.Item("precio_publico")
+            impDet = ROW.Item("atender_ahora") * ROW.Item("precio_unitario")
             dsctoDet = impDet * (ROW.Item("porcentaje_descuento") / 100)
 
             ROW.Item("descuento") = dsctoDet

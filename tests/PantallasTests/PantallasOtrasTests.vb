@@ -145,31 +145,41 @@ Public Class PantallasOtrasTests
         End Try
     End Sub
 
+    ''' <summary>GeneraDocMasivos (66) lists the approved order and invoices it in two parts at its lines' prices, which hold IGV (flag N, as
+    ''' PedidosEdit saves them: precio_publico is the price less IGV): the invoices add up to the order's total (issue 68 item 1).</summary>
     <Fact>
-    Public Sub GeneraDocMasivosListaElPedidoAprobadoYGeneraSuFactura()
+    Public Sub GeneraDocMasivosFacturaEnDosPartesLosPreciosDelPedido()
         Dim BL As New TelviZo.BusinessLogic.Pedidos_BL
-        Dim ped As New Pedidos_BE With {.IDPERSONA = 3, .IDALMACEN = 1, .IDSUCURSAL = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IMPORTE_NETO = 100, .IMPORTE_IMPUESTO = 18, .IMPORTE_TOTAL = 118,
-            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118}})}
+        Dim ped As New Pedidos_BE With {.IDPERSONA = 3, .IDALMACEN = 1, .IDSUCURSAL = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .FLAG_PRECIO_IMPONIBLE = "N", .IMPORTE_TOTAL = 1599.05D,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({
+                New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 10, .PRECIO_UNITARIO = 89.9D, .PRECIO_PUBLICO = 76.1864D, .PORCENTAJE_DESCUENTO = 5, .IMPORTE_TOTAL = 854.05D},
+                New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100002", .CANTIDAD = 5, .PRECIO_UNITARIO = 149D, .PRECIO_PUBLICO = 126.2712D, .IMPORTE_TOTAL = 745D}})}
         Assert.True(BL.nuevo(ped))
         BL.envioAprobacion(ped.IDPEDIDO, "VENTAS")
         Assert.True(BL.aprobarPedido(ped.IDPEDIDO, BL.traerPedidoPorId(ped.IDPEDIDO).IDAUDITORIA))
         Using pantalla As New GeneraDocMasivos
             pantalla.Show()
-            Ctl(pantalla, "btnBuscar").PerformClick()
-            Dim gv = Ctl(pantalla, "gvPrincipal"), limite = Now.AddSeconds(30)
-            Do
-                System.Windows.Forms.Application.DoEvents()
-            Loop Until Ctl(pantalla, "btnNuevo").Enabled OrElse Now > limite
-            Dim fila = Enumerable.Range(0, gv.RowCount).First(Function(i) CInt(gv.GetRowCellValue(i, "idpedido")) = ped.IDPEDIDO)
-            gv.FocusedRowHandle = fila
-            pantalla.verDetalle()
-            Do
-                System.Windows.Forms.Application.DoEvents()
-            Loop Until Ctl(pantalla, "gcPrincipal").Enabled OrElse Now > limite
-            Ctl(pantalla, "busDocumento").Codigo = "001"
-            pantalla.Grabar_Venta()
+            ' Three of the five at 149.00 with the ten first, the other two after.
+            For Each parte In {3D, 2D}
+                Ctl(pantalla, "btnBuscar").PerformClick()
+                Terminado(Ctl(pantalla, "hiloDatos"))
+                Dim gv = Ctl(pantalla, "gvPrincipal")
+                gv.FocusedRowHandle = Enumerable.Range(0, gv.RowCount).First(Function(i) CInt(gv.GetRowCellValue(i, "idpedido")) = ped.IDPEDIDO)
+                pantalla.verDetalle()
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                Ctl(pantalla, "gvDetalle").FocusedRowHandle = 1
+                Ctl(pantalla, "gvDetalle").SetRowCellValue(1, "atender_ahora", parte)
+                Ctl(pantalla, "busDocumento").Codigo = "001"
+                Ctl(pantalla, "txtNumero").EditValue = CInt(Ejecutar("SELECT MAX(numero_actual) + 1 FROM documento_serie WHERE codigo_documento = '001' AND numero_serie = @s", "@s", CInt(Ctl(pantalla, "cbSerie").EditValue)))
+                pantalla.Grabar_Venta()
+            Next
+            Terminado(Ctl(pantalla, "hiloDatos"))
         End Using
-        Assert.Equal("001", Ejecutar("SELECT MAX(c.codigo_documento) FROM detalle_documento d JOIN cabecera_documento c ON c.idtransaccion = d.idtransaccion WHERE d.idpedido = @p", "@p", ped.IDPEDIDO))
+        Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
+        Assert.Equal(1599.05D, CDec(Ejecutar("SELECT SUM(importe_total) FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
+        Assert.Equal(0D, CDec(Ejecutar("SELECT SUM(ABS(importe_subtotal + importe_impuesto - importe_total)) FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
+        Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM detalle_documento WHERE idpedido = @p AND precio_unitario NOT IN (89.90, 149.00)", "@p", ped.IDPEDIDO)))
+        Assert.Equal("10", BL.traerPedidoPorId(ped.IDPEDIDO).CODIGO_ESTADO)
     End Sub
 
     ''' <summary>Ecuador's Reg. Doc. Ventas (Tran_Documento_Venta_Ecuador_Edit, credential mantenimientos_Ecuador): a sale saved on
