@@ -235,6 +235,8 @@ Partial Public Class FacturarGuiasMasiva
             lindet.Glosa = "VENTA DE MERCADERIA"
             ' Lines not tied to a stock movement get idkardex 0.
             lindet.idkardex = IIf(IsDBNull(DRDTped!idkardex) = True, 0, DRDTped!idkardex)
+            ' The order the guide's line serves, which the invoice serves in its turn.
+            lindet.idpedido = Val(DRDTped!idpedido.ToString)
             lindet.Flag_Titulo = "N"
             lindet.Precio_Titulo = 0
             lindet.flag_promocion = "N"

@@ -172,6 +172,7 @@ Public Class Documento_Transaccion_BL
             Datos.Ejecutar("UPDATE cabecera_documento SET idkardex = @k WHERE idtransaccion = @id", "@k", BE.IdKardex, "@id", BE.IdTransaccion)
             ' The goods exit made by the invoice is invoiced with it: no guide left to invoice.
             Datos.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = cantidad WHERE idkardex = @k", "@k", BE.IdKardex)
+            Datos.Ejecutar(Pedidos_BL.Estado & "(SELECT idpedido FROM detalle_kardex WHERE idkardex = @k)", "@k", BE.IdKardex)
         End If
         Return BE.IdTransaccion
     End Function
@@ -241,10 +242,7 @@ Public Class Documento_Transaccion_BL
         l.Ejecutar("UPDATE pedido_detalle SET cantidad_atendida = cantidad_atendida + @signo * x.cantidad FROM (SELECT idpedido, codigo_producto, SUM(cantidad) AS cantidad " &
                    "FROM detalle_documento WHERE idtransaccion = @id AND idpedido <> 0 GROUP BY idpedido, codigo_producto) x WHERE pedido_detalle.idpedido = x.idpedido " &
                    "AND pedido_detalle.codigo_producto = x.codigo_producto", "@id", IdTransaccion, "@signo", Signo)
-        ' An approved order served in full is attended (10), served in part is partly attended (37), as the order screen shows them.
-        l.Ejecutar("UPDATE pedido SET codigo_estado = CASE WHEN NOT EXISTS (SELECT 1 FROM pedido_detalle d WHERE d.idpedido = pedido.idpedido AND d.cantidad_atendida < d.cantidad) THEN '10' " &
-                   "WHEN EXISTS (SELECT 1 FROM pedido_detalle d WHERE d.idpedido = pedido.idpedido AND d.cantidad_atendida > 0) THEN '37' ELSE '25' END WHERE codigo_estado IN ('25', '37', '10') " &
-                   "AND idpedido IN (SELECT idpedido FROM detalle_documento WHERE idtransaccion = @id AND idpedido <> 0)", "@id", IdTransaccion)
+        l.Ejecutar(Pedidos_BL.Estado & "(SELECT idpedido FROM detalle_documento WHERE idtransaccion = @id AND idpedido <> 0)", "@id", IdTransaccion)
     End Sub
 
     Private Shared Sub GrabarMovimiento(ByVal l As Datos.Lote, ByVal m As Documento_Transaccion_BE.MovimientoBE)

@@ -16,10 +16,18 @@ Public Class Pedidos_BL
         "LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN pedido_tipo t ON t.idpedido_tipo = a.idpedido_tipo " &
         "LEFT JOIN persona_local l ON l.idpersona = a.idpersona AND l.secuencia = a.idlocal WHERE 1 = 1"
 
+    ''' <summary>What the order line a has gone out in exits (guides) not yet invoiced: the invoiced part is in its cantidad_atendida.</summary>
+    Private Const AtendidoAlmacen As String = "COALESCE((SELECT SUM(x.cantidad - x.cantidad_facturada) FROM detalle_kardex x JOIN kardex k ON k.idkardex = x.idkardex WHERE x.idpedido = a.idpedido " &
+        "AND x.codigo_producto = a.codigo_producto AND k.tipo_movimiento = 'S' AND k.codigo_estado <> '05'), 0)"
+
+    ''' <summary>An approved order served in full, invoiced or gone out in its guides, is attended (10), served in part is partly attended (37),
+    ''' as the order screen shows them; the orders are given after it (IN (SELECT idpedido ...)).</summary>
+    Friend Const Estado As String = "UPDATE pedido SET codigo_estado = CASE WHEN NOT EXISTS (SELECT 1 FROM pedido_detalle a WHERE a.idpedido = pedido.idpedido AND a.cantidad_atendida + " & AtendidoAlmacen & " < a.cantidad) THEN '10' " &
+        "WHEN EXISTS (SELECT 1 FROM pedido_detalle a WHERE a.idpedido = pedido.idpedido AND a.cantidad_atendida + " & AtendidoAlmacen & " > 0) THEN '37' ELSE '25' END WHERE codigo_estado IN ('25', '37', '10') AND idpedido IN "
+
     ' FacturarGuiasMasiva reads the unit price by position, as the fifth column.
     Private Const Detalle As String = "SELECT a.idpedido, a.secuencia, a.codigo_padre, a.codigo_producto, a.precio_unitario, COALESCE(a.producto, pr.producto) AS producto, COALESCE(a.sku_cliente, '') AS sku_cliente, " &
-        "a.cantidad, a.cantidad_atendida, COALESCE((SELECT SUM(x.cantidad - x.cantidad_facturada) FROM detalle_kardex x JOIN kardex k ON k.idkardex = x.idkardex WHERE x.idpedido = a.idpedido " &
-        "AND x.codigo_producto = a.codigo_producto AND k.tipo_movimiento = 'S' AND k.codigo_estado <> '05'), 0) AS atendido_almacen, a.precio_bruto, a.precio_publico, a.porcentaje_descuento, a.descuento, " &
+        "a.cantidad, a.cantidad_atendida, " & AtendidoAlmacen & " AS atendido_almacen, a.precio_bruto, a.precio_publico, a.porcentaje_descuento, a.descuento, " &
         "a.porcentaje_impuesto, a.importe, a.importe AS importes, a.importe_neto, a.importe_impuesto, a.importe_total, a.flag_inafecto, 'N' AS flag_titulo, 0 AS idoferta, 0 AS precio_titulo, " &
         "COALESCE(a.obs, '') AS obs, a.flag_gasto_envio, a.codigo_estado, pr.codigo_unimed, pr.codigo_unimed AS unidad_medida, (SELECT u.codigo_tributario FROM unidad_medida u WHERE u.codigo_unimed = pr.codigo_unimed) AS codigo_sunat, b.idempresa, b.idsucursal, b.idalmacen, 0 AS tipo_interface, " &
         "a.cantidad + COALESCE((SELECT SUM(s.saldo) FROM almacen_saldo s WHERE s.codigo_producto = a.codigo_producto AND s.idalmacen = b.idalmacen), 0) AS ""StockDisponible"" " &

@@ -107,6 +107,33 @@ Public Class MayoristaTests
         Assert.Equal(0D, CDec(P.traerDetallePorId(ped.IDPEDIDO).Rows(0)("cantidad_atendida")))
     End Sub
 
+    ''' <summary>An approved order is served by its guides (GuiasPedidos saves them through Kardex_BL.Nuevo) whether they are invoiced yet or not: a
+    ''' guide invoice (Facturar Guías) carries the guide's order and marks the guide invoiced, and 66 (GeneraDocMasivos, states 25 and 37)
+    ''' offers only what no guide served (issue 68 item 3).</summary>
+    <Fact>
+    Public Sub Pedido_servido_por_sus_guias_queda_atendido_facturadas_o_no()
+        Dim P As New Pedidos_BL, ped = Pedido()
+        P.envioAprobacion(ped.IDPEDIDO, "VENTAS")
+        Assert.True(P.aprobarPedido(ped.IDPEDIDO, P.traerPedidoPorId(ped.IDPEDIDO).IDAUDITORIA))
+        Dim guia = Function() Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 2, .Codigo_Documento = "005", .Fecha = Now, .Codigo_Moneda = "01", .IdPersona = 3,
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1, .idpedido = ped.IDPEDIDO}})}, Nothing, Nothing, Nothing, Nothing)
+        Dim primera = guia()
+        Assert.Equal("37", P.traerPedidoPorId(ped.IDPEDIDO).CODIGO_ESTADO)
+        ' The first guide invoiced: the order stays partly served, and 66 offers the one unit left.
+        Dim venta As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today, .IdPersona = 3,
+            .Codigo_Moneda = "01", .Codigo_ForPag = "001", .Porc_Impuesto = 18, .Importe_SubTotal = 50, .Importe_IGV = 9, .Importe_Total = 59, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({
+            New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1, .Precio_Unitario = 59, .Importe_SubTotal = 50, .Importe_Impuesto = 9, .Importe_Total = 59,
+            .idkardex = primera, .idpedido = ped.IDPEDIDO}})}
+        Kardex_BL.facturarGuias(venta, Documento_Transaccion_BL.Nuevo(venta))
+        Assert.Equal("37", P.traerPedidoPorId(ped.IDPEDIDO).CODIGO_ESTADO)
+        Dim linea = P.traerDetallePorId(ped.IDPEDIDO).Rows(0)
+        Assert.Equal(1D, CDec(linea("cantidad")) - CDec(linea("cantidad_atendida")) - CDec(linea("atendido_almacen")))
+        ' The second guide serves the rest before it is invoiced: the order is served and leaves 66's list.
+        guia()
+        Assert.Equal("10", P.traerPedidoPorId(ped.IDPEDIDO).CODIGO_ESTADO)
+        Assert.Empty(P.traerPedidos(Today, Today, " a.codigo_estado in ('25','37') AND a.idpedido = " & ped.IDPEDIDO).Rows)
+    End Sub
+
     <Fact>
     Public Sub Orden_de_distribucion_se_planea_y_se_despacha()
         Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 1, .Idzona = 1, .Observacion = "RUTA PRUEBA"})
