@@ -44,7 +44,11 @@ Partial Public Class FacturarGuiasMasiva
             RemoveHandler busDocumento.Actualizado, AddressOf busDocumento_Actualizado
             txtCantidadLetra.Text = BE.cantidadletra
 
-            TB_DTPedGR = TelviZo.BusinessLogic.Kardex_BL.Listar_Todos_Detalles(idkardex, idalmacen)
+            ' The lines of every guide ticked for the order's customer, each priced from its own order below.
+            TB_DTPedGR = New DataTable
+            For Each guia As DataRow In TB.Select("ok = True AND idpersona = " & BE.IDPERSONA)
+                TB_DTPedGR.Merge(TelviZo.BusinessLogic.Kardex_BL.Listar_Todos_Detalles(guia("idkardex"), guia("idalmacen")))
+            Next
             Dim detalle As DataTable = busPed.traerDetallePorId(idpedido)
             Dim filaencontrada() As DataRow
 
@@ -53,7 +57,7 @@ Partial Public Class FacturarGuiasMasiva
             For Each row As DataRow In TB_DTPedGR.Rows
                 ' filaencontrada(0) throws when the product is not in the order detail. The Catch
                 ' below stores that message instead of showing it.
-                filaencontrada = detalle.Select("codigo_producto = '" + row.Item("codigo_producto") + "'", "")
+                filaencontrada = busPed.traerDetallePorId(row("idpedido")).Select("codigo_producto = '" + row.Item("codigo_producto") + "'", "")
                 ' Column 4 of the order detail is read as the unit price, so its column order must
                 ' hold.
                 row.Item("precio_unitario") = Convert.ToDecimal(filaencontrada(0).ItemArray(4).ToString)

@@ -122,11 +122,10 @@ Partial Public Class FacturarGuiasMasiva
         ' Reset on every click.
         _Id_Registro_FAC = 0
         Dim lstClientes As New ArrayList
-        For i As Integer = 0 To gvPrincipal.SelectedRowsCount - 1
-            ' Negative handles are group rows with no data row, so they are left out.
-            If gvPrincipal.GetSelectedRows()(i) >= 0 Then
-                lstClientes.Add(gvPrincipal.GetDataRow(gvPrincipal.GetSelectedRows()(i)))
-            End If
+        ' The guides ticked (ok) are invoiced together: one invoice for each customer, which verDetalleInicio fills with the
+        ' lines of every guide ticked for that customer.
+        For Each dr As DataRow In If(TB.Columns.Contains("ok"), TB.Select("ok = True"), New DataRow() {})
+            If Not lstClientes.Cast(Of DataRow).Any(Function(x) x("idpersona").Equals(dr("idpersona"))) Then lstClientes.Add(dr)
         Next
 
         If lstClientes.Count > 0 Then

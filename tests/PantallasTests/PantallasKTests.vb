@@ -62,8 +62,8 @@ Public Class PantallasKTests
     End Sub
 
     <Fact>
-    Public Sub FacturarGuiasMasivaFacturaLasGuiasDelClienteUnaVez()
-        ' An order of ten served on two guides of five; Generar Documentos invoices both guides chosen together.
+    Public Sub FacturarGuiasMasivaFacturaLasGuiasMarcadasDelClienteEnUnaFactura()
+        ' An order of ten served on two guides of five; Generar Documentos invoices both guides ticked in one invoice (issue 68 item 2).
         Dim BE As New Pedidos_BE With {.IDPERSONA = 1, .IDALMACEN = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .IMPORTE_TOTAL = 590,
             .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 10, .PRECIO_UNITARIO = 59, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 590}})}
         Dim BL As New Pedidos_BL
@@ -81,21 +81,20 @@ Public Class PantallasKTests
                 pantalla.Show()
                 Ctl(pantalla, "busCliente2").Codigo = "1"
                 Dim vista = Ctl(pantalla, "gvPrincipal")
-                Dim hasta = Now.AddSeconds(20)
-                While vista.RowCount < 2 AndAlso Now < hasta
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(50)
-                End While
-                vista.ClearSelection()
+                Esperar(Function() vista.RowCount >= 2)
                 For h = 0 To vista.RowCount - 1
-                    If guias.Contains(CInt(vista.GetRowCellValue(h, "idkardex"))) Then vista.SelectRow(h)
+                    If guias.Contains(CInt(vista.GetRowCellValue(h, "idkardex"))) Then vista.SetRowCellValue(h, "ok", True)
                 Next
                 Ctl(pantalla, "busCliente").Codigo = "1"
                 Ctl(pantalla, "busDocumento").Codigo = "001"
                 Ctl(pantalla, "deFechaVencimiento").EditValue = Now
                 Confirmando(Sub() pantalla.GetType().GetMethod("blbFacturarLetras_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pantalla, {Nothing, Nothing}))
             End Using
-            Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001'", "@a", antes)))
+            Dim idt = Ejecutar("SELECT idtransaccion FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001'", "@a", antes)
+            Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001'", "@a", antes)))
+            ' It holds both guides' lines, which serve the order (issue 68 item 3: its invoice reaches the order).
+            Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM detalle_documento WHERE idtransaccion = @t AND idpedido = @p", "@t", idt, "@p", BE.IDPEDIDO)))
+            Assert.Equal(10D, CDec(Ejecutar("SELECT cantidad_atendida FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)))
             ' Each guide is invoiced once, in full, and the screen does not offer it again.
             For Each k In guias
                 Assert.Equal(5D, CDec(Ejecutar("SELECT cantidad_facturada FROM detalle_kardex WHERE idkardex = @k", "@k", k)))
