@@ -45,6 +45,8 @@ CREATE TABLE IF NOT EXISTS mb_demo.pedido (
     idtipo_transferencia int DEFAULT 0, idecommerce int DEFAULT 0, idorder int DEFAULT 0, metodo_pago varchar(50), payment_gateway varchar(50), flag_cola varchar(1) DEFAULT 'N',
     flag_canje_letras varchar(1) DEFAULT 'N', idpersona_local int DEFAULT 0, usuario_aprobador varchar(50), fecha_envio_aprobacion timestamp, fecha_aprobacion timestamp,
     obs_rechazado varchar(500), idusuario varchar(50), codigo_estado varchar(2) DEFAULT '01', idauditoria int DEFAULT 0);
+-- Whether the order's party is a customer (S) or a supplier, and its seller a seller (S) or a buyer, as PedidosEdit reopens it.
+ALTER TABLE mb_demo.pedido ADD COLUMN IF NOT EXISTS flag_cliente varchar(1) DEFAULT 'S', ADD COLUMN IF NOT EXISTS flag_vendedor varchar(1) DEFAULT 'S';
 CREATE TABLE IF NOT EXISTS mb_demo.pedido_detalle (
     idpedido int NOT NULL, secuencia int NOT NULL, codigo_padre varchar(50), codigo_producto varchar(50), producto varchar(250), sku_cliente varchar(50),
     cantidad numeric(18,4) DEFAULT 0, cantidad_atendida numeric(18,4) DEFAULT 0, precio_unitario numeric(18,4) DEFAULT 0, precio_bruto numeric(18,4) DEFAULT 0,

@@ -4,7 +4,8 @@ Imports TelviZo.BusinessLogic
 ' Handlers of this screen's editors and grids, as FacturarPedidos and FacturarGuiasMasiva have them.
 Partial Public Class FacturarGuias
 
-    ''' <summary>Ticking guides in "ok" rebuilds the detail from their lines still to invoice, priced by the customer's list.</summary>
+    ''' <summary>Ticking guides in "ok" rebuilds the detail from their lines still to invoice, at the guide's sale price (an order's guide carries the order's),
+    ''' or priced by the customer's list when the guide has none.</summary>
     Private Sub gvPrincipal_CellValueChanged(sender As Object, e As CellValueChangedEventArgs) Handles gvPrincipal.CellValueChanged
         Try
             Dim facturado As New DataTable
@@ -23,7 +24,7 @@ Partial Public Class FacturarGuias
             For Each fila As DataRow In TBDet.Rows
                 Dim precio As Object = fila("precio_venta")
                 Dim dscto As Object = 0
-                If Not IsNothing(TBListaPrecios) AndAlso TBListaPrecios.Columns.Contains("codigo_producto") Then
+                If Val(precio.ToString) = 0 AndAlso Not IsNothing(TBListaPrecios) AndAlso TBListaPrecios.Columns.Contains("codigo_producto") Then
                     For Each item As DataRow In TBListaPrecios.Select("codigo_producto='" & CStr(fila("codigo_producto")).Replace("'", "''") & "'")
                         precio = item("precio")
                         If TBListaPrecios.Columns.Contains("porc_descuento") Then dscto = item("porc_descuento")

@@ -340,7 +340,9 @@ Partial Public Class GeneraDocMasivos
 
             If rpta > 0 Then
                 AlertControl1.Show(Me, "Nuevo Doc. Venta", "Se grabo el Doc. Venta", "Ok", My.Resources.ok)
-                txtNumeroDocumentoAlmacen.EditValue = ""
+                ' The next document takes the numbers after these: the invoice's next and the guide's series moved on.
+                txtNumero.EditValue = BE.Numero_Documento
+                buscaCorrelativo()
                 actualizar()
 
             End If

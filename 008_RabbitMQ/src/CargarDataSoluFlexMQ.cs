@@ -56,8 +56,8 @@ namespace RabbitMQ
                 PAYMENT_GATEWAY = (string)o["gateway"],
                 IDPEDIDO_TIPO = Primero(new Pedidos_BL().listarTodosTipo().Select("descripcion = 'E-COMMERCE'"), "idpedido_tipo"),
                 IDPERSONA = Cliente(documento),
-                // Paid on the web (cash); invoiced (factura) to a RUC of 11 digits, else a receipt (boleta).
-                CODIGO_FORPAG = "001",
+                // Paid on the web (cash) unless the store gives payment terms (the term of as many days); invoiced (factura) to a RUC of 11 digits, else a receipt (boleta).
+                CODIGO_FORPAG = Primero(FormaPagoBL.listarTodos().Select("nro_dias = " + ((int?)(o["payment_terms"] as JObject)?["due_in_days"] ?? 0)), "codigo_forpag", "001"),
                 CODIGO_DOCUMENTO_GENERAR = (documento ?? "").Trim().Length == 11 ? "001" : "003",
                 // Facturar Pedidos adds the IGV to the prices ("S") unless the store's prices include it ("N").
                 FLAG_PRECIO_IMPONIBLE = incluido ? "N" : "S",
@@ -112,6 +112,8 @@ namespace RabbitMQ
 
         /// <summary>The web order's type (E-COMMERCE, which the orders screen lists it under) and warehouse (ALMACEN ON WEB of the web branch, which Facturar Pedidos lists).</summary>
         static int Primero(System.Data.DataRow[] filas, string campo) => filas.Length == 0 ? 0 : Convert.ToInt32(filas[0][campo]);
+
+        static string Primero(System.Data.DataRow[] filas, string campo, string ninguno) => filas.Length == 0 ? ninguno : Convert.ToString(filas[0][campo]);
 
         /// <summary>The customer whose document (DNI/RUC) the order's billing company gives, else the one "various" customer.</summary>
         static int Cliente(string documento)

@@ -135,7 +135,7 @@ Public Class Kardex_BL
             l.Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, precio_unitario, costo_movimiento, costo_movimientod, " &
                 "precio_venta, importe_total, idorden, idrequerimiento, idsolicitud, idpedido, idseparacion, idkardex_referencia, idmaquinaria, partida, numero_lote, " &
                 "glosa_detalle, porc_descuento, importe_subtotal, importe_impuesto, codigo_estado) VALUES (@k, @n, @Codigo_Producto, @Codigo_UniMed, @Cantidad, @Precio_Unitario, @Costo_Movimiento, @Costo_MovimientoD, " &
-                "@Precio_venta, @Importe_total, @IdOrden, @IdRequerimiento, NULLIF(@Idsolicitud, 0), NULLIF(@idpedido, 0), NULLIF(@Idseparacion, 0), " &
+                "COALESCE(NULLIF(@Precio_venta, 0), " & PrecioPedido & ", 0), @Importe_total, @IdOrden, @IdRequerimiento, NULLIF(@Idsolicitud, 0), NULLIF(@idpedido, 0), NULLIF(@Idseparacion, 0), " &
                 "NULLIF(@Idkardex_referencia, 0), NULLIF(@Idmaquinaria, 0), @Partida, @numero_lote, @Glosa_detalle, @Porc_descuento, @Importe_subtotal, @Importe_impuesto, COALESCE(@Codigo_Estado, '01'))",
                 Datos.DeBE(d, "@k", BE.IdKardex, "@n", If(d.Secuencia > 0, d.Secuencia, n)))
         Next
@@ -144,6 +144,9 @@ Public Class Kardex_BL
         If BE.Codigo_Documento = "005" Then Documento_Serie_BL.Avanzar(l, "005", BE.Numero_Serie, BE.Numero_Documento)
         Return BE.IdKardex
     End Function
+
+    ''' <summary>A line that serves an order and carries no sale price is priced as the order sold it (its total with IGV by unit), which Facturar Guías invoices.</summary>
+    Private Const PrecioPedido As String = "(SELECT MAX(p.importe_total / NULLIF(p.cantidad, 0)) FROM pedido_detalle p WHERE p.idpedido = @idpedido AND p.codigo_producto = @Codigo_Producto)"
 
     ''' <summary>Moves almacen_saldo by the lines of the stored document (not annulled): Signo 1 as it is saved, -1 before it is replaced, annulled or deleted.</summary>
     Private Shared Sub Saldos(l As Datos.Lote, IdKardex As Integer, Signo As Integer)

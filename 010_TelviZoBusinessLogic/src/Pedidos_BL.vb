@@ -39,13 +39,13 @@ Public Class Pedidos_BL
                 "idvendedor, codigo_comprador, idsucursal, idlista, porcentaje_impuesto, importe_neto, importe_descuento, importe_impuesto, importe_total, importe_inafecto, " &
                 "descuento_importe, importe_flete, porc_descuento, tipo_cambio, codigo_documento_generar, comentario, flag_aprobado, flag_precio_imponible, orden_cliente, idlocal, " &
                 "fecha_vencimiento, contacto_nombre, contacto_email, nom_contacto, email_contacto, dni_contacto, nro_telefono, direccion_entrega, ubigeo_torbetor, idagencia, " &
-                "idpedido_tipo, idtipo_transferencia, idinterface_pedido, idecommerce, idorder, metodo_pago, payment_gateway, flag_cola, flag_canje_letras, idpersona_local, idusuario, codigo_estado, idauditoria) " &
+                "idpedido_tipo, idtipo_transferencia, idinterface_pedido, idecommerce, idorder, metodo_pago, payment_gateway, flag_cola, flag_canje_letras, idpersona_local, idusuario, codigo_estado, idauditoria, flag_cliente, flag_vendedor) " &
                 "VALUES (@FECHA, @IDEMPRESA, @NUMERO_SERIE, @NUMERO_PEDIDO, @CODIGO_DOCUMENTO, @IDPERSONA, @CODIGO_MONEDA, @CODIGO_FORPAG, @IDALMACEN, @IDVENDEDOR, " &
                 "@CODIGO_COMPRADOR, @IDSUCURSAL, @IDLISTA, @PORCENTAJE_IMPUESTO, @IMPORTE_NETO, @IMPORTE_DESCUENTO, @IMPORTE_IMPUESTO, @IMPORTE_TOTAL, @IMPORTE_INAFECTO, " &
                 "@DESCUENTO_IMPORTE, @IMPORTE_FLETE, @PORC_DESCUENTO, @TIPO_CAMBIO, @CODIGO_DOCUMENTO_GENERAR, @COMENTARIO, COALESCE(@FLAG_APROBADO, 'N'), @FLAG_PRECIO_IMPONIBLE, " &
                 "@ORDEN_CLIENTE, @IDLOCAL, @FECHA_VENCIMIENTO, @CONTACTO_NOMBRE, @CONTACTO_EMAIL, @NOM_CONTACTO, @EMAIL_CONTACTO, @DNI_CONTACTO, @NRO_TELEFONO, @DIRECCION_ENTREGA, " &
                 "@UBIGEO_TORBETOR, @IDAGENCIA, @IDPEDIDO_TIPO, @IDTIPO_TRANSFERENCIA, @IDINTERFACE_PEDIDO, @IDECOMMERCE, @IDORDER, @METODO_PAGO, @PAYMENT_GATEWAY, COALESCE(@FLAG_COLA, 'N'), " &
-                "COALESCE(@FLAG_CANJE_LETRAS, 'N'), @IDPERSONA_LOCAL, @usuario, @CODIGO_ESTADO, @IDAUDITORIA)", Datos.DeBE(BE, "@usuario", Datos.Usuario()))
+                "COALESCE(@FLAG_CANJE_LETRAS, 'N'), @IDPERSONA_LOCAL, @usuario, @CODIGO_ESTADO, @IDAUDITORIA, COALESCE(@FLAG_CLIENTE, 'S'), COALESCE(@FLAG_VENDEDOR, 'S'))", Datos.DeBE(BE, "@usuario", Datos.Usuario()))
             Grabar(l, BE)
             l.Confirmar()
         End Using
@@ -62,7 +62,8 @@ Public Class Pedidos_BL
                 "importe_impuesto = @IMPORTE_IMPUESTO, importe_total = @IMPORTE_TOTAL, importe_inafecto = @IMPORTE_INAFECTO, descuento_importe = @DESCUENTO_IMPORTE, " &
                 "importe_flete = @IMPORTE_FLETE, codigo_documento_generar = @CODIGO_DOCUMENTO_GENERAR, comentario = @COMENTARIO, orden_cliente = @ORDEN_CLIENTE, idlocal = @IDLOCAL, " &
                 "fecha_vencimiento = @FECHA_VENCIMIENTO, direccion_entrega = @DIRECCION_ENTREGA, idagencia = @IDAGENCIA, idpedido_tipo = @IDPEDIDO_TIPO, idinterface_pedido = @IDINTERFACE_PEDIDO, " &
-                "flag_canje_letras = COALESCE(@FLAG_CANJE_LETRAS, flag_canje_letras), idauditoria = @IDAUDITORIA WHERE idpedido = @IDPEDIDO", Datos.DeBE(BE))
+                "idtipo_transferencia = @IDTIPO_TRANSFERENCIA, codigo_comprador = @CODIGO_COMPRADOR, flag_cliente = COALESCE(@FLAG_CLIENTE, flag_cliente), " &
+                "flag_vendedor = COALESCE(@FLAG_VENDEDOR, flag_vendedor), flag_canje_letras = COALESCE(@FLAG_CANJE_LETRAS, flag_canje_letras), idauditoria = @IDAUDITORIA WHERE idpedido = @IDPEDIDO", Datos.DeBE(BE))
             l.Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @id", "@id", BE.IDPEDIDO)
             l.Ejecutar("DELETE FROM pedido_movimiento WHERE idpedido = @id", "@id", BE.IDPEDIDO)
             Grabar(l, BE)
@@ -79,8 +80,9 @@ Public Class Pedidos_BL
                 l.Ejecutar("INSERT INTO pedido_detalle (idpedido, secuencia, codigo_padre, codigo_producto, producto, sku_cliente, cantidad, cantidad_atendida, precio_unitario, " &
                     "precio_bruto, precio_publico, porcentaje_descuento, descuento, porcentaje_impuesto, importe, importe_neto, importe_impuesto, importe_total, flag_inafecto, " &
                     "flag_gasto_envio, obs, codigo_estado) VALUES (@id, @s, @CODIGO_PADRE, @CODIGO_PRODUCTO, @PRODUCTO, @SKU_CLIENTE, @CANTIDAD, @CANTIDAD_ATENDIDA, @PRECIO_UNITARIO, " &
-                    "@PRECIO_BRUTO, @PRECIO_PUBLICO, @PORCENTAJE_DESCUENTO, @DESCUENTO, @PORCENTAJE_IMPUESTO, @IMPORTE, @IMPORTE_NETO, @IMPORTE_IMPUESTO, @IMPORTE_TOTAL, " &
-                    "COALESCE(@FLAG_INAFECTO, 'N'), COALESCE(@flag_gasto_envio, 'N'), @obs, COALESCE(@CODIGO_ESTADO, '01'))", Datos.DeBE(d, "@id", BE.IDPEDIDO, "@s", s))
+                    "@PRECIO_BRUTO, @PRECIO_PUBLICO, @PORCENTAJE_DESCUENTO, @DESCUENTO, @PORCENTAJE_IMPUESTO, @IMPORTE, @IMPORTE_NETO, @IMPORTE_IMPUESTO, " &
+                    "COALESCE(NULLIF(@IMPORTE_TOTAL, 0), @IMPORTE + COALESCE(NULLIF(@IMPORTE_IMPUESTO, 0), @IMPORTE * @igv / 100)), " &
+                    "COALESCE(@FLAG_INAFECTO, 'N'), COALESCE(@flag_gasto_envio, 'N'), @obs, COALESCE(@CODIGO_ESTADO, '01'))", Datos.DeBE(d, "@id", BE.IDPEDIDO, "@s", s, "@igv", BE.PORCENTAJE_IMPUESTO))
             Next
         End If
         s = 0

@@ -132,11 +132,15 @@ Public Class Persona_BL
             Next
         End If
         If BE.Locales IsNot Nothing Then
+            ' A store keeps its code in the customer's files and its warehouse (Tortevex's), which the customers' editors don't carry.
+            Dim antes = l.Tabla("SELECT secuencia, codigo, idalmacen FROM persona_local WHERE idpersona = @id", "@id", id)
             l.Ejecutar("DELETE FROM persona_local WHERE idpersona = @id", "@id", id)
             For Each c In BE.Locales
+                Dim a = antes.Select("secuencia = " & Val(c.SECUENCIA))
                 l.Ejecutar("INSERT INTO persona_local (idpersona, secuencia, numero_identidad, agencia, direccion, departamento, provincia, distrito, zona, idagencia, idzona, " &
-                           "ubigeo, observacion) VALUES (@id, CAST(@SECUENCIA AS int), @NUMERO_IDENTIDAD, @AGENCIA, @DIRECCION, @DEPARTAMENTO, @PROVINCIA, @DISTRITO, @ZONA, " &
-                           "@IDAGENCIA, @IDZONA, @UBIGEO, @OBSERVACION)", Datos.DeBE(c, "@id", id))
+                           "ubigeo, observacion, codigo, idalmacen) VALUES (@id, CAST(@SECUENCIA AS int), @NUMERO_IDENTIDAD, @AGENCIA, @DIRECCION, @DEPARTAMENTO, @PROVINCIA, @DISTRITO, @ZONA, " &
+                           "@IDAGENCIA, @IDZONA, @UBIGEO, @OBSERVACION, @codigo, COALESCE(@idalmacen, 0))",
+                           Datos.DeBE(c, "@id", id, "@codigo", If(a.Length > 0, a(0)("codigo"), Nothing), "@idalmacen", If(a.Length > 0, a(0)("idalmacen"), Nothing)))
             Next
         End If
     End Sub
