@@ -11,8 +11,9 @@ Public Class PantallasComercialPedidosTests
         Entorno.Iniciar()
     End Sub
 
-    ''' <summary>Opens the approved web order in FacturarPedidos, serves the quantities given (Nothing: what is offered) and invoices them.</summary>
-    Private Shared Function Facturar(idpedido As Integer, ParamArray atender() As Object) As DataTable
+    ''' <summary>Opens the approved web order in FacturarPedidos, serves the quantities given (Nothing: what is offered) and invoices them
+    ''' as the document given against a guide (Nothing: the order's document to generate with its default motive); gives the lines offered.</summary>
+    Private Shared Function Facturar(idpedido As Integer, documento As String, ParamArray atender() As Object) As DataTable
         Using pantalla As New FacturarPedidos
             pantalla.Show()
             Ctl(pantalla, "cbAlmacen").EditValue = "91"   ' the web warehouse whose orders are listed (Buscar asks for it; saving lists them again)
@@ -25,8 +26,12 @@ Public Class PantallasComercialPedidosTests
             For i = 0 To atender.Length - 1
                 If atender(i) IsNot Nothing Then Ctl(pantalla, "gvDetalle").SetRowCellValue(i, "atender_ahora", atender(i))
             Next
-            Ctl(pantalla, "busDocumento").Codigo = "001"
-            Ctl(pantalla, "cboMotivo").EditValue = "02"
+            If documento IsNot Nothing Then
+                Ctl(pantalla, "busDocumento").Codigo = documento
+                Ctl(pantalla, "cboMotivo").EditValue = "02"
+            End If
+            ' Totals are shown to the cent (207.90 with IGV included is 176.19 + 31.71, not 176.1864...).
+            det.ExtendedProperties("neto") = Ctl(pantalla, "txtImporteNeto").Text
             Ctl(pantalla, "cbFormaPago").EditValue = "001"
             pantalla.Grabar_Venta()
             Terminado(Ctl(pantalla, "hiloDatos"))
@@ -46,10 +51,10 @@ Public Class PantallasComercialPedidosTests
         BL.aprobarPedido(BE.IDPEDIDO, 0)
         Try
             ' One unit of the first line and the whole second line: the order is partly served.
-            Facturar(BE.IDPEDIDO, 1D, Nothing)
+            Facturar(BE.IDPEDIDO, "001", 1D, Nothing)
             Assert.Equal("37", Ejecutar("SELECT codigo_estado FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO))
             ' Offered again with only what is left, then invoiced: served in full, it leaves the list.
-            Dim det = Facturar(BE.IDPEDIDO)
+            Dim det = Facturar(BE.IDPEDIDO, "001")
             Assert.Equal({2D, 0D}, det.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("atender_ahora"))).ToArray())
             Assert.Equal("10", Ejecutar("SELECT codigo_estado FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO))
             Assert.Equal(0, BL.TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & BE.IDPEDIDO).Rows.Count)
@@ -62,7 +67,33 @@ Public Class PantallasComercialPedidosTests
     End Sub
 
     <Fact>
-    Public Sub PedidosTortevexProcesoCreaElPedidoDeLaTiendaConSusLineas()
+    Public Sub FacturarPedidosFacturaConBoletaElPedidoWebSinEmpresaYSuSalidaDelAlmacenWeb()
+        ' A store order with no company to invoice: the loader asks for a receipt (003), prices with IGV included.
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 1, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2, .CODIGO_MONEDA = "01",
+            .CODIGO_FORPAG = "001", .CODIGO_DOCUMENTO_GENERAR = "003", .FLAG_PRECIO_IMPONIBLE = "N", .IMPORTE_TOTAL = 207.9D,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 3, .PRECIO_PUBLICO = 69.3D, .IMPORTE_TOTAL = 207.9D}})}
+        Dim BL As New Pedidos_BL
+        BL.nuevo(BE)
+        BL.envioAprobacion(BE.IDPEDIDO, "ADMIN")
+        BL.aprobarPedido(BE.IDPEDIDO, 0)
+        Try
+            ' The receipt's default motive (VENTA, it had none) sells from stock: the goods leave the web warehouse on a guide.
+            Assert.Equal("176.19", Facturar(BE.IDPEDIDO, Nothing).ExtendedProperties("neto"))
+            Dim idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Assert.Equal("003 207.90", Ejecutar("SELECT codigo_documento || ' ' || importe_total FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt))
+            Assert.Equal(3D, CDec(Ejecutar("SELECT d.cantidad FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idtransaccion = @t AND k.codigo_documento = '005' AND k.idalmacen = 91", "@t", idt)))
+        Finally
+            Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p))", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM kardex WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PedidosTortevexProcesoCreaElPedidoDeLaTiendaYSuGuiaSeFacturaASusPrecios()
         Dim orden = CStr(Now.Ticks Mod 1000000000)
         Using pantalla As New PedidosTortevexProceso
             pantalla.Show()
@@ -82,13 +113,33 @@ Public Class PantallasComercialPedidosTests
             Ctl(pantalla, "txtOrdenCliente").EditValue = orden
             pantalla.grabar()
         End Using
-        Dim id = Ejecutar("SELECT idpedido FROM pedido WHERE orden_cliente = @o", "@o", orden)
+        Dim id = Ejecutar("SELECT idpedido FROM pedido WHERE orden_cliente = @o", "@o", orden), guia = 0
         Try
             Assert.NotNull(id)
             ' The order is the store's (Tortevex's store 002 is its second delivery place) and carries the three lines.
             Assert.Equal(2, CInt(Ejecutar("SELECT idlocal FROM pedido WHERE idpedido = @p", "@p", id)))
             Assert.Equal(3, CInt(Ejecutar("SELECT COUNT(*) FROM pedido_detalle WHERE idpedido = @p", "@p", id)))
+            ' Each line keeps its total with the order's IGV (100 + 18 ...; it stayed 0.00), as the order's 354.00.
+            Assert.Equal(354D, CDec(Ejecutar("SELECT SUM(importe_total) FROM pedido_detalle WHERE idpedido = @p", "@p", id)))
+            ' Its guide, as GuiasPedidos writes it (the order's lines, no sale price), carries the order's prices with IGV (59 a unit),
+            ' which Facturar Guías invoices before the customer's price list (69.90).
+            guia = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "005", .IdMovimiento = 2, .Tipo_Persona = 1, .IdPersona = 774, .Fecha = Now,
+                .Detalles = New Pedidos_BL().traerDetallePorId(id).Rows.Cast(Of DataRow)().Select(Function(f) New Kardex_BE.DetalleBE With {
+                    .Codigo_Producto = CStr(f("codigo_producto")), .Cantidad = CDec(f("cantidad")), .idpedido = CInt(id)}).ToList()}, Nothing, Nothing, Nothing, Nothing)
+            Using pantalla As New FacturarGuias
+                pantalla.Show()
+                Dim tb = Kardex_BL.salidasPorFacturar(0, "a.idkardex = " & guia)
+                tb.Columns.Add("ok", GetType(Boolean))
+                tb.Rows(0)("ok") = False
+                pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+                pantalla.GetType().GetField("TBListaPrecios", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, ListaPrecio_BL.traerListaPreciosDetalleItem(1, 2, ""))
+                Ctl(pantalla, "gcPrincipal").DataSource = tb
+                Ctl(pantalla, "gvPrincipal").SetRowCellValue(0, "ok", True)
+                Dim det = DirectCast(Ctl(pantalla, "gcDetalle").DataSource, DataTable)
+                Assert.Equal({59D, 59D, 59D}, det.Rows.Cast(Of DataRow)().Select(Function(f) CDec(f("precio_publico"))).ToArray())
+            End Using
         Finally
+            If guia > 0 Then Kardex_BL.eliminar(guia)
             Ejecutar("DELETE FROM pedido_detalle WHERE idpedido IN (SELECT idpedido FROM pedido WHERE orden_cliente = @o)", "@o", orden)
             Ejecutar("DELETE FROM pedido WHERE orden_cliente = @o", "@o", orden)
         End Try
@@ -191,6 +242,48 @@ Public Class PantallasComercialPedidosTests
             Dim BE = DirectCast(pantalla.GetType().GetField("BE", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), Pedidos_BE)
             Assert.Equal(118D, BE.Detalles(0).IMPORTE_TOTAL)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClienteEditGrabaATortevexConSusLocales()
+        Using pantalla As New ClienteEdit With {.Id_Registro = 774}
+            pantalla.Show()
+            For Each t In {"txtNombreComercial:TORTEVEX", "txtDireccionEntrega:AV. PETIT THOUARS 4350", "txtCiudad:LIMA", "txtEmail:compras@tortevex.example"}
+                Ctl(pantalla, t.Split(":"c)(0)).EditValue = t.Split(":"c)(1)
+            Next
+            For Each c In {"cboClienteCanalCliente:1", "cboListaPrecios:1", "cboTipoPrecio:2", "cboPais:167", "cboDepartamento:1150", "cboProvincia:2501", "cboDistrito:350122"}
+                Ctl(pantalla, c.Split(":"c)(0)).Codigo = c.Split(":"c)(1)
+            Next
+            Ctl(pantalla, "cbZona").EditValue = 2
+            ' Its stores are saved again (a NULL place stopped the save) and keep their code in Tortevex's files and their warehouse.
+            pantalla.Grabar()
+            Assert.Equal("1", pantalla.Tag)
+        End Using
+        Assert.Equal("001/2 002/0", Ejecutar("SELECT string_agg(codigo || '/' || idalmacen, ' ' ORDER BY secuencia) FROM persona_local WHERE idpersona = 774"))
+    End Sub
+
+    <Fact>
+    Public Sub PedidosEditReabreElPedidoEnSuClienteYVendedorYGuardaSuTransferencia()
+        ' Saved as PedidosEdit prepares it: a customer's order with a seller.
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 15, .IDVENDEDOR = 1, .FLAG_CLIENTE = "S", .FLAG_VENDEDOR = "S", .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .IDPEDIDO_TIPO = 1,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 1, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 59}})}
+        Dim BL As New Pedidos_BL
+        BL.nuevo(BE)
+        Try
+            Using pantalla As New PedidosEdit With {.Idpedido = BE.IDPEDIDO, .ClienteP = 1}
+                pantalla.Show()
+                ' It reopened on Proveedor/Comprador, with no Razón Social or seller.
+                Assert.Equal({0, 0}, {Ctl(pantalla, "rgCliente").SelectedIndex, Ctl(pantalla, "rgComprador").SelectedIndex})
+                Assert.Equal({"CLIENTE DEMO S.A.C.", "1"}, {CStr(Ctl(pantalla, "cboAuxiliar").Descripcion), CStr(Ctl(pantalla, "cboVendedor").Codigo)})
+            End Using
+            ' A transfer of supplies chosen when editing is kept (it stayed 0).
+            BE.IDINTERFACE_PEDIDO = 3 : BE.IDTIPO_TRANSFERENCIA = 33
+            BL.actualizar(BE)
+            Assert.Equal(33, CInt(Ejecutar("SELECT idtipo_transferencia FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)))
+        Finally
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+        End Try
     End Sub
 
     <Fact>

@@ -167,7 +167,12 @@ Public Class PantallasOtrasTests
                 System.Windows.Forms.Application.DoEvents()
             Loop Until Ctl(pantalla, "gcPrincipal").Enabled OrElse Now > limite
             Ctl(pantalla, "busDocumento").Codigo = "001"
+            Ctl(pantalla, "cboMotivo").EditValue = "01"   ' VENTA: the goods leave on a guide
             pantalla.Grabar_Venta()
+            ' The next document is offered the invoice's and the guide's next numbers (it kept the invoice's used one and cleared the guide's).
+            Dim usados = CStr(Ejecutar("SELECT c.numero_documento || ' ' || k.numero_documento FROM cabecera_documento c JOIN kardex k ON k.idtransaccion = c.idtransaccion " &
+                                       "WHERE c.idtransaccion = (SELECT MAX(idtransaccion) FROM detalle_documento WHERE idpedido = @p)", "@p", ped.IDPEDIDO)).Split(" "c)
+            Assert.Equal({CInt(usados(0)) + 1, CInt(usados(1)) + 1}, {CInt(Ctl(pantalla, "txtNumero").EditValue), CInt(Val(Ctl(pantalla, "txtNumeroDocumentoAlmacen").EditValue))})
         End Using
         Assert.Equal("001", Ejecutar("SELECT MAX(c.codigo_documento) FROM detalle_documento d JOIN cabecera_documento c ON c.idtransaccion = d.idtransaccion WHERE d.idpedido = @p", "@p", ped.IDPEDIDO))
     End Sub

@@ -67,6 +67,16 @@ namespace RabbitMQTests
         }
 
         [Fact]
+        public void PedidoDeLaTiendaConPlazoTomaLaFormaDePagoDeSusDias()
+        {
+            string numero = (DateTime.Now.Ticks % 100000000 + 4).ToString();
+            new CargarDataSoluFlexMQ().CargarDataPedidosEC("{\"order_number\":" + numero + ",\"currency\":\"PEN\",\"total_price\":\"59.00\",\"payment_terms\":{\"due_in_days\":30}," +
+                                                         "\"line_items\":[{\"sku\":\"1000100001\",\"quantity\":1,\"price\":\"59.00\"}]}");
+            // Net 30 on the web is CREDITO 30 DIAS (it was always 001, CONTADO).
+            Assert.Equal("003", Pedido(numero, "codigo_forpag"));
+        }
+
+        [Fact]
         public void PedidoDeLaTiendaSinLineasNoSeCargaYQuedaEnLaBandeja()
         {
             string numero = (DateTime.Now.Ticks % 100000000 + 3).ToString();
