@@ -179,7 +179,8 @@ Public Class PantallasOtrasTests
     End Sub
 
     ''' <summary>GeneraDocMasivos (66) lists the approved order and invoices it in two parts at its lines' prices, which hold IGV (flag N, as
-    ''' PedidosEdit saves them: precio_publico is the price less IGV): the invoices add up to the order's total (issue 68 item 1).</summary>
+    ''' PedidosEdit saves them: precio_publico is the price less IGV): the invoices add up to the order's total (issue 68 item 1); after a save
+    ''' it offers the next invoice and guide numbers (item 6).</summary>
     <Fact>
     Public Sub GeneraDocMasivosFacturaEnDosPartesLosPreciosDelPedido()
         Dim BL As New TelviZo.BusinessLogic.Pedidos_BL
@@ -204,9 +205,14 @@ Public Class PantallasOtrasTests
                 Ctl(pantalla, "gvDetalle").SetRowCellValue(1, "atender_ahora", parte)
                 Ctl(pantalla, "busDocumento").Codigo = "001"
                 Ctl(pantalla, "txtNumero").EditValue = CInt(Ejecutar("SELECT MAX(numero_actual) + 1 FROM documento_serie WHERE codigo_documento = '001' AND numero_serie = @s", "@s", CInt(Ctl(pantalla, "cbSerie").EditValue)))
+                Ctl(pantalla, "cboMotivo").EditValue = "01"   ' VENTA: the goods leave on a guide
                 pantalla.Grabar_Venta()
             Next
             Terminado(Ctl(pantalla, "hiloDatos"))
+            ' The next document is offered the invoice's and the guide's next numbers (it kept the invoice's used one and cleared the guide's).
+            Dim usados = CStr(Ejecutar("SELECT c.numero_documento || ' ' || k.numero_documento FROM cabecera_documento c JOIN kardex k ON k.idtransaccion = c.idtransaccion " &
+                                       "WHERE c.idtransaccion = (SELECT MAX(idtransaccion) FROM detalle_documento WHERE idpedido = @p)", "@p", ped.IDPEDIDO)).Split(" "c)
+            Assert.Equal({CInt(usados(0)) + 1, CInt(usados(1)) + 1}, {CInt(Ctl(pantalla, "txtNumero").EditValue), CInt(Val(Ctl(pantalla, "txtNumeroDocumentoAlmacen").EditValue))})
         End Using
         Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
         Assert.Equal(1599.05D, CDec(Ejecutar("SELECT SUM(importe_total) FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
