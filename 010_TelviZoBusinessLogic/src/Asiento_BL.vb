@@ -9,14 +9,19 @@ Public Class Asiento_BL
         Dim Vou As New Voucher_BE With {.IdVoucher = BE.IdVoucher, .Codigo_Libro = ConfigurationManager.AppSettings("codigo_libro_letra_x_cobrar"), .Fecha = BE.Fecha,
             .Anio = BE.Fecha.Year, .Mes = BE.Fecha.Month, .Glosa = BE.Glosa, .Tipo_Cambio = tc, .Codigo_Moneda = BE.Codigo_Moneda, .Moneda = If(BE.Codigo_Moneda = "01", "S", "$"),
             .Flag_Automatico = "S", .Flag_Asiento_LetraXCobrar = "S", .IdAuditoria = 0, .Detalles = New List(Of Voucher_BE.DetalleBE)}
+        Dim ultima As Voucher_BE.DetalleBE = Nothing
         If TB_Cuota IsNot Nothing Then
             For Each r As DataRow In TB_Cuota.Rows
                 Dim moneda = CStr(Valor(r, "codigo_moneda", BE.Codigo_Moneda))
-                Dim d = Linea(Vou, moneda, CDec(Valor(r, "importe_total", Valor(r, "importe", 0))), "D", tc)
+                ' The letter's amount is the one its screen shows (importe); a reopened credit's letters also carry the total they were saved with.
+                Dim d = Linea(Vou, moneda, CDec(Valor(r, "importe", Valor(r, "importe_total", 0))), "D", tc)
                 d.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica(If(moneda = "01", "LETRAS POR COBRAR MN", "LETRAS POR COBRAR ME"), BE.Fecha.Year)
                 d.Codigo_Documento = CStr(Valor(r, "codigo_documento", "")) : d.Documento = CStr(Valor(r, "documento", ""))
+                ' A letter not issued yet (first save) is of the letters' document type, as the credit issues it.
+                If d.Codigo_Documento = "" Then d.Codigo_Documento = Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar")
                 d.Fecha_Vencimiento = CDate(Valor(r, "fecha_vencimiento", BE.Fecha))
                 d.IdPersona = BE.IdPersona : d.Tipo_Persona = BE.Tipo_Persona
+                ultima = d
             Next
         End If
         If TB_Det IsNot Nothing Then
@@ -34,7 +39,15 @@ Public Class Asiento_BL
                 If CStr(Valor(r, "glosa", "")) <> "" Then d.Glosa = CStr(r("glosa"))
             Next
         End If
+        ' The letters split the credit in its currency: the last one takes what rounding leaves in the other, so the voucher balances in both.
+        If ultima IsNot Nothing AndAlso Saldo(Vou, BE.Codigo_Moneda = "01") = 0 Then
+            If BE.Codigo_Moneda = "01" Then ultima.Importe_Dolares -= Saldo(Vou, False) Else ultima.Importe_Soles -= Saldo(Vou, True)
+        End If
         Return Vou
+    End Function
+
+    Private Shared Function Saldo(ByVal Vou As Voucher_BE, ByVal Soles As Boolean) As Decimal
+        Return Vou.Detalles.Sum(Function(d) If(d.DH = "H", -1D, 1D) * If(Soles, d.Importe_Soles, d.Importe_Dolares))
     End Function
 
     Private Shared Function Linea(ByVal Vou As Voucher_BE, ByVal Moneda As String, ByVal Importe As Decimal, ByVal DH As String, ByVal tc As Decimal) As Voucher_BE.DetalleBE

@@ -221,31 +221,58 @@ Public Class PantallasFinanzasTests
         Assert.Equal(80D, PorCobrar(doc).Value)
     End Sub
 
-    ''' <summary>Letras x Cobrar (307): a credit opened again and saved updates its letter (it is not issued again) and keeps the invoice it cancels
-    ''' settled in Facturación (299).</summary>
-    <Fact>
-    Public Sub CreditoReabiertoConservaSuLetra()
-        Dim doc = VentaAlCredito(40D, 15)
+    ''' <summary>A credit of one letter (numero) of 40.00 due in 15 days that cancels the invoice doc, as Letras x Cobrar (307) saves it.</summary>
+    Private Shared Function CreditoDeUnaLetra(doc As Documento_Transaccion_BE, glosa As String, numero As Integer) As Integer
         Dim letra As New Documento_Transaccion_BE With {.Codigo_Documento = Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar"), .Numero_Serie = 1,
-            .Numero_Documento = 62, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(15), .IdPersona = 15, .Tipo_Persona = 1, .Codigo_Moneda = "01",
+            .Numero_Documento = numero, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(15), .IdPersona = 15, .Tipo_Persona = 1, .Codigo_Moneda = "01",
             .Tipo_Cambio = 3.75D, .Importe_Total = 40D, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)}
-        Dim id = Credito_BL.Nuevo(New Credito_BE With {.Fecha = Today, .Importe = 40D, .Tipo_Cambio = 3.75D, .Glosa = "CREDITO REABIERTO", .Codigo_Moneda = "01",
+        Return Credito_BL.Nuevo(New Credito_BE With {.Fecha = Today, .Importe = 40D, .Tipo_Cambio = 3.75D, .Glosa = glosa, .Codigo_Moneda = "01",
             .IdPersona = 15, .Tipo_Persona = 1, .Detalles = New List(Of Credito_BE.DetalleBE)}, Nothing, Nothing, New List(Of Documento_Transaccion_BE) From {letra},
             New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = doc.IdTransaccion, .fecha = Today,
             .codigo_moneda = "01", .importe = 40D, .importe_mn = 40D, .importe_me = 10.67D, .tipo_cambio = 3.75D}})
-        Using F As New Tran_Documento_Letra_X_Cobrar_Edit With {.Id_Registro = id, .Padre = New Tran_Documento_Letra_X_Cobrar}, t As New Timer With {.Interval = 200}
-            ' The voucher's print dialog that follows the save is closed without printing.
+    End Function
+
+    ''' <summary>Grabar of the credit opened again: the voucher's print dialog that follows the save is closed without printing.</summary>
+    Private Shared Sub GrabarCredito(F As Tran_Documento_Letra_X_Cobrar_Edit)
+        Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
                                    For Each v In Application.OpenForms.OfType(Of Tran_Voucher_Imprimir).ToList()
                                        v.Close()
                                    Next
                                End Sub
-            F.Show()
             t.Start()
             Confirmando(AddressOf F.Grabar)
         End Using
+    End Sub
+
+    ''' <summary>Letras x Cobrar (307): a credit opened again and saved updates its letter (it is not issued again) and keeps the invoice it cancels
+    ''' settled in Facturación (299).</summary>
+    <Fact>
+    Public Sub CreditoReabiertoConservaSuLetra()
+        Dim doc = VentaAlCredito(40D, 15)
+        Dim id = CreditoDeUnaLetra(doc, "CREDITO REABIERTO", 62)
+        Using F As New Tran_Documento_Letra_X_Cobrar_Edit With {.Id_Registro = id, .Padre = New Tran_Documento_Letra_X_Cobrar}
+            F.Show()
+            GrabarCredito(F)
+        End Using
         Assert.Equal(1L, CLng(Ejecutar("SELECT COUNT(*) FROM credito_documento WHERE idcredito = @c", "@c", id)))
         Assert.Null(PorCobrar(doc))
+    End Sub
+
+    ''' <summary>Letras x Cobrar (307): a credit opened again and split into two letters is saved with a voucher of its two letters as the screen
+    ''' recalculated them (not as first saved), of the letters' document type, that balances in soles and dollars.</summary>
+    <Fact>
+    Public Sub CreditoReabiertoAsientaSusNuevasLetras()
+        Dim id = CreditoDeUnaLetra(VentaAlCredito(40D, 15), "CREDITO EN DOS LETRAS", 63)
+        Using F As New Tran_Documento_Letra_X_Cobrar_Edit With {.Id_Registro = id, .Padre = New Tran_Documento_Letra_X_Cobrar}
+            F.Show()
+            Ctl(F, "spCuota").EditValue = 2
+            GrabarCredito(F)
+        End Using
+        Dim idv = Ejecutar("SELECT idvoucher FROM credito WHERE idcredito = @c", "@c", id)
+        Assert.Equal("N", CStr(Ejecutar("SELECT asiento_descuadrado FROM voucher WHERE idvoucher = @v", "@v", idv)))
+        Assert.Equal(2L, CLng(Ejecutar("SELECT COUNT(*) FROM voucher_detalle WHERE idvoucher = @v AND dh = 'D' AND importe_soles = 20 AND codigo_documento = @d",
+                                       "@v", idv, "@d", Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar"))))
     End Sub
 
     ''' <summary>An Ecuador retention counts once, in the receivables (298) and in Facturación (299), also when it is corrected in Retenciones (308).</summary>
