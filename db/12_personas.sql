@@ -105,3 +105,10 @@ INSERT INTO mb_demo.reloj (idreloj, reloj, idsucursal) VALUES (1, 'RELOJ PRINCIP
 
 -- The demo business customer's seller, whom the sales screens that take the customer's own seller (the Ecuador sale) fill in.
 INSERT INTO mb_demo.persona_vendedor (idpersona, idvendedor) VALUES (15, 1) ON CONFLICT DO NOTHING;
+
+-- A natural person who bills services by fee receipt (recibo por honorarios): the fee receipt's editor lists only suppliers who are natural persons.
+INSERT INTO mb_demo.persona (persona, apellido_paterno, apellido_materno, nombres, tipo_identidad, numero_identidad, direccion, flag_pnatural, flag_multiple, codigo_forpag)
+SELECT 'TORRES RAMIREZ ANA', 'TORRES', 'RAMIREZ', 'ANA', '02', '40123456', 'CALLE LAS FLORES 321, LIMA', 'S', 'N', '01'
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.persona WHERE numero_identidad = '40123456');
+INSERT INTO mb_demo.persona_tipo (idpersona, tipo) SELECT p.idpersona, 2 FROM mb_demo.persona p WHERE p.numero_identidad = '40123456'
+AND NOT EXISTS (SELECT 1 FROM mb_demo.persona_tipo t WHERE t.idpersona = p.idpersona AND t.tipo = 2);

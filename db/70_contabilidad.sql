@@ -252,6 +252,12 @@ INSERT INTO mb_demo.tipo_cambio (codigo_moneda, fecha, tc_compra, tc_venta, codi
 INSERT INTO mb_demo.partida (partida, descripcion, tipo) VALUES ('E001', 'COMPRA DE MERCADERIA', 'E'), ('E002', 'SERVICIOS BASICOS', 'E'), ('I001', 'VENTAS', 'I') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.partida_cuenta (partida, anio, cuenta) SELECT p.partida, y, p.cuenta FROM (VALUES ('E001', '6011'), ('E002', '6361'), ('I001', '7011')) AS p(partida, cuenta)
     CROSS JOIN generate_series(2020, 2030) AS y ON CONFLICT DO NOTHING;
+-- A budget item of the works (flag_obra), which the fee receipt's editor lists: professional fees, on their expense account.
+ALTER TABLE mb_demo.partida ADD COLUMN IF NOT EXISTS flag_obra varchar(1) DEFAULT 'N';
+INSERT INTO mb_demo.plan_contable (idplancontable, anio, cuenta, descripcion, flag_ultimonivel, auxiliar_obligatorio, documento_obligatorio, codigo_moneda)
+    SELECT y - 2019, y, '6321', 'ASESORIA Y CONSULTORIA', 'S', 'N', 'N', '01' FROM generate_series(2020, 2030) AS y ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.partida (partida, descripcion, tipo, flag_obra) VALUES ('E003', 'HONORARIOS PROFESIONALES', 'E', 'S') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.partida_cuenta (partida, anio, cuenta) SELECT 'E003', y, '6321' FROM generate_series(2020, 2030) AS y ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.concepto_contable (codigo_concepto, descripcion) VALUES (1, 'COBRANZA A CLIENTES'), (2, 'PAGO A PROVEEDORES'), (3, 'ANTICIPOS') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.concepto_contable_cuenta (codigo_concepto, anio, cuenta) SELECT c.id, y, c.cuenta FROM (VALUES (1, '1212'), (2, '4212'), (3, '122')) AS c(id, cuenta)
     CROSS JOIN generate_series(2020, 2030) AS y ON CONFLICT DO NOTHING;

@@ -8,4 +8,4 @@ ON CONFLICT (idbusqueda) DO NOTHING;
 -- M_PARTIDAS: the budget items under the name and columns that given filters of the partida finders use
 -- (ingreso_egreso, flag_obra, partida_padre); the items have no parent here.
 CREATE OR REPLACE VIEW mb_demo.m_partidas AS
-    SELECT p.partida, p.descripcion, p.tipo, p.tipo AS ingreso_egreso, 'N' AS flag_obra, CAST(NULL AS varchar(20)) AS partida_padre, p.codigo_estado FROM mb_demo.partida p;
+    SELECT p.partida, p.descripcion, p.tipo, p.tipo AS ingreso_egreso, CAST(COALESCE(p.flag_obra, 'N') AS text) AS flag_obra, CAST(NULL AS varchar(20)) AS partida_padre, p.codigo_estado FROM mb_demo.partida p;

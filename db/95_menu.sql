@@ -304,6 +304,8 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 (304, 'No Registrado', 287, 'Tran_Liquidacion_No_Registrado', 17, 23),
 (305, 'Programacion Pagos', 287, 'Tran_Documento_Recepcion_Programacion', 18, 23),
 (306, 'Recepcion de Documentos Programados', 287, 'Tran_Documento_Recepcion_Programacion_Recepcion', 19, 23),
+(292, 'Recepcion Doc. Compra', 287, 'Tran_Documento_Recepcion_Compra_Edit', 19, 23),
+(301, 'Recepcion Recibo por Honorarios', 287, 'Tran_Documento_Recepcion_Honorario_Edit', 19, 23),
 (307, 'Reg. Letras x Cobrar', 287, 'Tran_Documento_Letra_X_Cobrar', 20, 23),
 (308, 'Retenciones', 287, 'Retenciones', 21, 23),
 (309, 'Terceros', 287, 'Man_Tercero', 22, 23),

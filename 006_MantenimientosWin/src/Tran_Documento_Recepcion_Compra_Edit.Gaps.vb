@@ -18,6 +18,9 @@ Partial Public Class Tran_Documento_Recepcion_Compra_Edit
                 deFechaEmision.EditValue = Now
                 deFechaRecepcion.EditValue = Now
                 deFechaVencimiento.EditValue = Now
+                ' A new document takes the day's selling rate and the month's IGV, as the fee receipt's editor does.
+                txtTipoCambio.EditValue = Tipo_Cambio_BL.Obtener_TC_Venta("02", Now)
+                Tasa_IGV(Now.Year, Now.Month)
                 Me.Text = " Recepcion del Documento de Compra"
             Else
                 BE = Documento_Recepcion_BL.Obtener_Cabecera(_Id_Registro)
@@ -64,6 +67,21 @@ Partial Public Class Tran_Documento_Recepcion_Compra_Edit
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
+    End Sub
+
+    ''' <summary>Agregar [F1]: the line typed in the purchase line dialog (Tran_Documento_Recepcion_Compra_No_Registrado, at the document's
+    ''' IGV and year) joins the detail.</summary>
+    Private Sub btnAgregar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAgregar.ItemClick
+        Dim f As New Tran_Documento_Recepcion_Compra_No_Registrado With {.BE = New Documento_Recepcion_BE.DetalleBE, .IGV = Val(CStr(cbIGV.EditValue)),
+            .Anio = CDate(deFechaEmision.EditValue).Year, .Glosa = CStr(txtGlosa.EditValue)}
+        f.ShowDialog()
+        If CStr(f.Tag) <> "1" Then Return
+        Dim r = TB.NewRow()
+        r("secuencia") = TB.Rows.Count + 1 : r("dh") = f.BE.DH : r("glosa") = f.BE.Glosa : r("partida") = f.BE.Partida : r("partida_nombre") = f.BE.Partida_Nombre
+        r("centro_costo") = f.BE.Centro_Costo : r("tipo_calculo") = f.BE.Tipo_Calculo : r("flag_detraccion") = f.BE.Flag_Detraccion : r("cantidad") = f.BE.Cantidad
+        r("pu") = f.BE.PU : r("importe") = f.BE.Importe : r("no_afecto") = f.BE.No_Afecto : r("impuesto") = f.BE.Impuesto : r("total") = f.BE.Total
+        TB.Rows.Add(r)
+        Actualizar_Labels()
     End Sub
 
     Public Function Validar_Cabecera() As Boolean

@@ -213,7 +213,6 @@ Partial Public Class Tran_Documento_Recepcion_Honorario_Edit
             End If
 
             Dim Dialogo As New Mensaje_Confirmacion
-            Dialogo.Dispose()
             Dialogo.Titulo = "Recepccion del Doc. Honorario"
             Dialogo.Mensaje = "¿Desea Generar la Recepccion del Doc. Honorario?"
             Dim Respuesta As Boolean

@@ -113,6 +113,43 @@ Public Class PantallasFinanzasTests
         End Try
     End Sub
 
+    ''' <summary>Finanzas' rows Recepcion Doc. Compra and Recepcion Recibo por Honorarios open their editors on a new document: a supplier invoice
+    ''' with a line added by Agregar [F1] (the purchase line dialog) and a fee receipt of the natural person and works item seeded are received.</summary>
+    <Fact>
+    Public Sub FacturaYReciboDeHonorariosSeRecepcionanDesdeElMenu()
+        Dim numero = CStr(Now.Ticks Mod 10000000)
+        Try
+            Using principal As New Principal, t As New Timer With {.Interval = 200}
+                principal.Show()
+                Dim compra As Tran_Documento_Recepcion_Compra_Edit = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Documento_Recepcion_Compra_Edit"))
+                Ctl(compra, "busProveedor").Codigo = "2" : Ctl(compra, "busDocumento").Codigo = "001"
+                Ctl(compra, "txtNumeroDocumento").EditValue = numero : Ctl(compra, "txtGlosa").EditValue = "FACTURA DEL MENU"
+                ' The line dialog: an item of 100.00 (its IGV 18.00), Grabar.
+                AddHandler t.Tick, Sub()
+                                       For Each d In Application.OpenForms.OfType(Of Tran_Documento_Recepcion_Compra_No_Registrado).ToList()
+                                           Ctl(d, "busGeneral").Codigo = "E001" : Ctl(d, "busCentroCostos").Codigo = "1" : Ctl(d, "txtImporte").EditValue = 100D
+                                           Ctl(d, "btnGrabar").PerformClick()
+                                       Next
+                                   End Sub
+                t.Start()
+                Ctl(compra, "btnAgregar").PerformClick()
+                Confirmando(AddressOf compra.Grabar)
+                Dim honorario As Tran_Documento_Recepcion_Honorario_Edit = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Documento_Recepcion_Honorario_Edit"))
+                Ctl(honorario, "busProveedor").Codigo = CStr(Ejecutar("SELECT idpersona FROM persona WHERE numero_identidad = '40123456'"))
+                Ctl(honorario, "busDocumento").Codigo = "002" : Ctl(honorario, "busPartida").Codigo = "E003"
+                Ctl(honorario, "txtSerieDocumento").EditValue = "001" : Ctl(honorario, "txtNumeroDocumento").EditValue = numero
+                Ctl(honorario, "txtGlosa").EditValue = "RECIBO DEL MENU" : Ctl(honorario, "txtImporte").EditValue = 500D
+                Confirmando(AddressOf honorario.Grabar)
+            End Using
+            Assert.Equal(118D, CDec(Ejecutar("SELECT total_soles FROM documentos_recepcion_cabecera WHERE codigo_documento = '001' AND documento = @d", "@d", numero)))
+            Assert.Equal(500D, CDec(Ejecutar("SELECT total_soles FROM documentos_recepcion_cabecera WHERE codigo_documento = '002' AND documento = @d", "@d", "001-" & numero)))
+        Finally
+            Ejecutar("DELETE FROM documentos_recepcion_detalle WHERE codigo_recepcion IN (SELECT codigo_recepcion FROM documentos_recepcion_cabecera WHERE documento IN (@a, @b))",
+                     "@a", numero, "@b", "001-" & numero)
+            Ejecutar("DELETE FROM documentos_recepcion_cabecera WHERE documento IN (@a, @b)", "@a", numero, "@b", "001-" & numero)
+        End Try
+    End Sub
+
     ''' <summary>Contabilizar Ventas Crédito (319): a collection of Ver Cancelación (298) is posted with its cash on the debit, and the list shows its voucher.</summary>
     <Fact>
     Public Sub CobranzaDeCreditoSeContabilizaConSuDebe()

@@ -234,6 +234,8 @@ namespace DevExpress.XtraEditors
             if (mask == null) return text;
             if (mask.MaskType == MaskType.Numeric)
             {
+                // As in the editor it stands in for, the value keeps its type: one that was text (a designer's "") stays text.
+                if (EditValue is string) return text;
                 if (string.IsNullOrWhiteSpace(text)) return null;
                 return decimal.TryParse(text, NumberStyles.Any, CultureInfo.CurrentCulture, out decimal d) ? (object)d : text;
             }
