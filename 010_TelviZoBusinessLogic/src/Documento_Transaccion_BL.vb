@@ -23,11 +23,11 @@ Public Class Documento_Transaccion_BL
         "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total * a.tipo_cambio ELSE a.importe_total END AS importe_total_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE COALESCE(a.importe_total / NULLIF(a.tipo_cambio, 0), 0) END AS importe_total_dolares, " &
         "CASE WHEN a.codigo_moneda = '02' THEN a.importe_subtotal * a.tipo_cambio ELSE a.importe_subtotal END AS importe_subtotal_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_subtotal ELSE COALESCE(a.importe_subtotal / NULLIF(a.tipo_cambio, 0), 0) END AS importe_subtotal_dolares, " &
         "CASE WHEN a.codigo_moneda = '02' THEN a.importe_impuesto * a.tipo_cambio ELSE a.importe_impuesto END AS importe_igv_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_impuesto ELSE COALESCE(a.importe_impuesto / NULLIF(a.tipo_cambio, 0), 0) END AS importe_igv_dolares, " &
-        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE COALESCE(m.cobrado, 0) END AS importe_acuenta_soles, CASE WHEN a.codigo_moneda = '02' THEN COALESCE(m.cobrado, 0) ELSE 0 END AS importe_acuenta_dolares, " &
-        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total - COALESCE(m.cobrado, 0) END AS importe_saldo_soles, " &
-        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS importe_saldo_dolares, " &
-        "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total - COALESCE(m.cobrado, 0) END AS saldo_total_soles, " &
-        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS saldo_total_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN COALESCE(m.cobrado, 0) * a.tipo_cambio ELSE COALESCE(m.cobrado, 0) END AS importe_acuenta_soles, CASE WHEN a.codigo_moneda = '02' THEN COALESCE(m.cobrado, 0) ELSE COALESCE(COALESCE(m.cobrado, 0) / NULLIF(a.tipo_cambio, 0), 0) END AS importe_acuenta_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN (a.importe_total - COALESCE(m.cobrado, 0)) * a.tipo_cambio ELSE a.importe_total - COALESCE(m.cobrado, 0) END AS importe_saldo_soles, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE COALESCE((a.importe_total - COALESCE(m.cobrado, 0)) / NULLIF(a.tipo_cambio, 0), 0) END AS importe_saldo_dolares, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN (a.importe_total - COALESCE(m.cobrado, 0)) * a.tipo_cambio ELSE a.importe_total - COALESCE(m.cobrado, 0) END AS saldo_total_soles, " &
+        "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE COALESCE((a.importe_total - COALESCE(m.cobrado, 0)) / NULLIF(a.tipo_cambio, 0), 0) END AS saldo_total_dolares, " &
         "CASE WHEN CURRENT_DATE - CAST(a.fecha_vencimiento AS date) <= 30 THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS ""30_dias_saldo"", " &
         "CASE WHEN CURRENT_DATE - CAST(a.fecha_vencimiento AS date) BETWEEN 31 AND 60 THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS ""31_60_dias_saldo"", " &
         "CASE WHEN CURRENT_DATE - CAST(a.fecha_vencimiento AS date) BETWEEN 61 AND 90 THEN a.importe_total - COALESCE(m.cobrado, 0) ELSE 0 END AS ""61_90_dias_saldo"", " &

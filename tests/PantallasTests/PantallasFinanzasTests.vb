@@ -92,6 +92,24 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Compensación (293) in dollars, Agregar Doc.: a soles document half collected shows what was collected and its balance in dollars
+    ''' too, as its total (they were 0.00), as 298's US$ columns do.</summary>
+    <Fact>
+    Public Sub DocumentoEnSolesMuestraSuSaldoEnDolares()
+        Dim doc = VentaAlCredito(75D)
+        Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
+            .idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_forma_pagoventa = "001", .codigo_moneda = "01", .tipo_cambio = 3.75D, .importe = 37.5D,
+            .importe_mn = 37.5D, .importe_me = 10D}})
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Using F As New Tran_Registrado With {.Programa = General.ePrograma.Aplicaciones_Contables, .IdPersona = 3, .Filtro_P = "1 = 0",
+                                             .Filtro_C = "a.idtransaccion = " & doc.IdTransaccion}
+            F.Show()
+            Terminado(Ctl(F, "BackgroundWorker1"))
+            Dim fila = DirectCast(Ctl(F, "GridControl1").DataSource, DataTable).Rows(0)
+            Assert.Equal({20D, 10D, 10D}, {"importe_total_dolares", "importe_acuenta_dolares", "importe_saldo_dolares"}.Select(Function(c) Math.Round(CDec(fila(c)), 2)))
+        End Using
+    End Sub
+
     ''' <summary>A scheduled supplier invoice opened from its schedule (306) offers Procesar and Rechazar and its payment forms.</summary>
     <Fact>
     Public Sub FacturaProgramadaSeProcesaORechazaAlRecepcionarla()
