@@ -206,10 +206,10 @@ Public Class SaldosInicialesEdit
     End Sub
 
     ''' <summary>
-    ''' Totals are recomputed only when a unit cost changes. Changing the quantity, boxes or bottles
+    ''' Totals are recomputed when a unit cost or the quantity changes. Changing the boxes or bottles
     ''' alone does not refresh them.
     ''' </summary>
-    Private Sub txtCostoUnitarioSoles_EditValueChanged(sender As Object, e As EventArgs) Handles txtCostoUnitarioSoles.EditValueChanged
+    Private Sub txtCostoUnitarioSoles_EditValueChanged(sender As Object, e As EventArgs) Handles txtCostoUnitarioSoles.EditValueChanged, txtCantidad.EditValueChanged
         Select Case General.CredencialSistema
             Case General.eCredencial.Nordelor
                 If busGeneral.Codigo <> Nothing Then
@@ -238,7 +238,7 @@ Public Class SaldosInicialesEdit
     ''' <summary>
     ''' Same calculation as the soles total, applied to the dollar cost.
     ''' </summary>
-    Private Sub txtCostoUnitarioDolares_EditValueChanged(sender As Object, e As EventArgs) Handles txtCostoUnitarioDolares.EditValueChanged
+    Private Sub txtCostoUnitarioDolares_EditValueChanged(sender As Object, e As EventArgs) Handles txtCostoUnitarioDolares.EditValueChanged, txtCantidad.EditValueChanged
         Select Case General.CredencialSistema
             Case General.eCredencial.Nordelor
                 If busGeneral.Codigo <> Nothing Then

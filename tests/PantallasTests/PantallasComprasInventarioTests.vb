@@ -145,4 +145,22 @@ Public Class PantallasComprasInventarioTests
         Assert.Equal("CONFORME", BE.Obs_Aprobado)
     End Sub
 
+    ''' <summary>Saldo Inicial del Producto (220): a saved balance whose quantity alone is changed (30 at 12.50) is saved with the total cost of the
+    ''' new quantity, 375.00 (it kept the old total, 312.50).</summary>
+    <Fact>
+    Public Sub SaldoInicialConOtraCantidadGuardaSuCostoTotal()
+        SaldosIniciales_BL.Nuevo(New SaldosIniciales_BE With {.Codigo_Almacen = "1", .Anio = 2025, .Codigo_Producto = "1000100002", .Fecha_Inicial = New Date(2025, 1, 1),
+            .Cantidad = 25, .Costo_MN = 312.5D, .Precio_MN = 12.5D})
+        Try
+            Using F As New SaldosInicialesEdit With {.Codigo_Almacen = "1", .Anio = 2025, .Codigo_Producto = "1000100002"}
+                F.Show()
+                Ctl(F, "txtCantidad").EditValue = 30D
+                F.Grabar()
+            End Using
+            Assert.Equal(375D, SaldosIniciales_BL.Obetener("1", 2025, "1000100002").Costo_MN)
+        Finally
+            Ejecutar("DELETE FROM saldos_iniciales WHERE anio = 2025 AND codigo_producto = '1000100002'")
+        End Try
+    End Sub
+
 End Class
