@@ -185,7 +185,7 @@ Partial Public Class Tran_Solicitud_Edit
                     TB.Rows.Add(T1)
 
                     ' Each new product gets a single distribution line carrying its full quantity,
-                    ' with the picker's warehouse, project 0 and the header delivery date.
+                    ' with the picker's warehouse, project 0 and the delivery date picked for it.
                     Dim D1 As DataRow = TB_Dist.NewRow
                     D1("secuencia") = 1
                     D1("codigo_producto") = row("codigo_producto")
@@ -194,7 +194,7 @@ Partial Public Class Tran_Solicitud_Edit
                     D1("cantidad_solicitada") = row("cantidad")
                     D1("centro_costo") = ""
                     D1("idproyecto") = 0
-                    D1("fecha_entrega") = deFechaEntrega.EditValue
+                    D1("fecha_entrega") = Producto_Edit.Fecha_entrega
                     D1("idcentrogestion") = ""
                     TB_Dist.Rows.Add(D1)
                 End If

@@ -63,6 +63,34 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
+    ''' <summary>Solicitudes > Nuevo, a product picked with a delivery date of its own (the product picker's F. Entrega): the request's line is
+    ''' saved with that date, not the header's.</summary>
+    <Fact>
+    Public Sub LineaDeSolicitudGuardaLaFechaDeEntregaElegida()
+        Dim fecha = Today.AddDays(9)
+        Using pantalla As New Tran_Solicitud_Edit With {.Id_Registro = 0}, t As New Timer With {.Interval = 200}
+            ' The picker: warehouse, date and product searched, then the product found ticked with its quantity, Aceptar.
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of Tran_Productos_Edit).ToList()
+                                       Dim productos As DataTable = Ctl(f, "gcProductos").DataSource
+                                       If CStr(Ctl(f, "txtFlitro").EditValue) <> "1000100001" Then
+                                           Ctl(f, "cboAlmacen").Codigo = "1" : Ctl(f, "deFechaEntrega").EditValue = fecha : Ctl(f, "txtFlitro").EditValue = "1000100001"
+                                           Ctl(f, "btnBuscar").PerformClick()
+                                       ElseIf productos IsNot Nothing AndAlso productos.Rows.Count > 0 AndAlso Not Ctl(f, "BackgroundWorker1").IsBusy Then
+                                           productos.Rows(0)("ok") = True : productos.Rows(0)("cantidad") = 2D
+                                           f.Grabar()
+                                       End If
+                                   Next
+                               End Sub
+            pantalla.Show()
+            t.Start()
+            pantalla.Producto()
+            t.Stop()
+            Confirmando(AddressOf pantalla.Grabar)
+            Assert.Equal(fecha, CDate(Compra_Solicitud_BL.Listar_Todos_Detalles(pantalla.Id_Registro).Rows(0)("fecha_entrega")))
+        End Using
+    End Sub
+
     ''' <summary>Parte de Entrada Directa > Generar Parte de Entrada: the order's pending line comes into the entry, in the
     ''' order's warehouse, each caption on its field's row.</summary>
     <Fact>
