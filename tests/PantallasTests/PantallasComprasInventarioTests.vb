@@ -63,6 +63,34 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
+    ''' <summary>Solicitudes > Nuevo, a product picked with a delivery date of its own (the product picker's F. Entrega): the request's line is
+    ''' saved with that date, not the header's.</summary>
+    <Fact>
+    Public Sub LineaDeSolicitudGuardaLaFechaDeEntregaElegida()
+        Dim fecha = Today.AddDays(9)
+        Using pantalla As New Tran_Solicitud_Edit With {.Id_Registro = 0}, t As New Timer With {.Interval = 200}
+            ' The picker: warehouse, date and product searched, then the product found ticked with its quantity, Aceptar.
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of Tran_Productos_Edit).ToList()
+                                       Dim productos As DataTable = Ctl(f, "gcProductos").DataSource
+                                       If CStr(Ctl(f, "txtFlitro").EditValue) <> "1000100001" Then
+                                           Ctl(f, "cboAlmacen").Codigo = "1" : Ctl(f, "deFechaEntrega").EditValue = fecha : Ctl(f, "txtFlitro").EditValue = "1000100001"
+                                           Ctl(f, "btnBuscar").PerformClick()
+                                       ElseIf productos IsNot Nothing AndAlso productos.Rows.Count > 0 AndAlso Not Ctl(f, "BackgroundWorker1").IsBusy Then
+                                           productos.Rows(0)("ok") = True : productos.Rows(0)("cantidad") = 2D
+                                           f.Grabar()
+                                       End If
+                                   Next
+                               End Sub
+            pantalla.Show()
+            t.Start()
+            pantalla.Producto()
+            t.Stop()
+            Confirmando(AddressOf pantalla.Grabar)
+            Assert.Equal(fecha, CDate(Compra_Solicitud_BL.Listar_Todos_Detalles(pantalla.Id_Registro).Rows(0)("fecha_entrega")))
+        End Using
+    End Sub
+
     ''' <summary>Parte de Entrada Directa > Generar Parte de Entrada: the order's pending line comes into the entry, in the
     ''' order's warehouse, each caption on its field's row.</summary>
     <Fact>
@@ -143,6 +171,24 @@ Public Class PantallasComprasInventarioTests
         Dim BE = Compra_Solicitud_BL.Obtener_Cabecera(id)
         Assert.Equal("S", BE.Flag_Aprobado)
         Assert.Equal("CONFORME", BE.Obs_Aprobado)
+    End Sub
+
+    ''' <summary>Saldo Inicial del Producto (220): a saved balance whose quantity alone is changed (30 at 12.50) is saved with the total cost of the
+    ''' new quantity, 375.00 (it kept the old total, 312.50).</summary>
+    <Fact>
+    Public Sub SaldoInicialConOtraCantidadGuardaSuCostoTotal()
+        SaldosIniciales_BL.Nuevo(New SaldosIniciales_BE With {.Codigo_Almacen = "1", .Anio = 2025, .Codigo_Producto = "1000100002", .Fecha_Inicial = New Date(2025, 1, 1),
+            .Cantidad = 25, .Costo_MN = 312.5D, .Precio_MN = 12.5D})
+        Try
+            Using F As New SaldosInicialesEdit With {.Codigo_Almacen = "1", .Anio = 2025, .Codigo_Producto = "1000100002"}
+                F.Show()
+                Ctl(F, "txtCantidad").EditValue = 30D
+                F.Grabar()
+            End Using
+            Assert.Equal(375D, SaldosIniciales_BL.Obetener("1", 2025, "1000100002").Costo_MN)
+        Finally
+            Ejecutar("DELETE FROM saldos_iniciales WHERE anio = 2025 AND codigo_producto = '1000100002'")
+        End Try
     End Sub
 
 End Class

@@ -92,6 +92,24 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Compensación (293) in dollars, Agregar Doc.: a soles document half collected shows what was collected and its balance in dollars
+    ''' too, as its total (they were 0.00), as 298's US$ columns do.</summary>
+    <Fact>
+    Public Sub DocumentoEnSolesMuestraSuSaldoEnDolares()
+        Dim doc = VentaAlCredito(75D)
+        Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
+            .idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_forma_pagoventa = "001", .codigo_moneda = "01", .tipo_cambio = 3.75D, .importe = 37.5D,
+            .importe_mn = 37.5D, .importe_me = 10D}})
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Using F As New Tran_Registrado With {.Programa = General.ePrograma.Aplicaciones_Contables, .IdPersona = 3, .Filtro_P = "1 = 0",
+                                             .Filtro_C = "a.idtransaccion = " & doc.IdTransaccion}
+            F.Show()
+            Terminado(Ctl(F, "BackgroundWorker1"))
+            Dim fila = DirectCast(Ctl(F, "GridControl1").DataSource, DataTable).Rows(0)
+            Assert.Equal({20D, 10D, 10D}, {"importe_total_dolares", "importe_acuenta_dolares", "importe_saldo_dolares"}.Select(Function(c) Math.Round(CDec(fila(c)), 2)))
+        End Using
+    End Sub
+
     ''' <summary>A scheduled supplier invoice opened from its schedule (306) offers Procesar and Rechazar and its payment forms.</summary>
     <Fact>
     Public Sub FacturaProgramadaSeProcesaORechazaAlRecepcionarla()
@@ -110,6 +128,43 @@ Public Class PantallasFinanzasTests
             End Using
         Finally
             Ejecutar("DELETE FROM documentos_recepcion_cabecera WHERE codigo_recepcion = @id", "@id", id)
+        End Try
+    End Sub
+
+    ''' <summary>Finanzas' rows Recepcion Doc. Compra and Recepcion Recibo por Honorarios open their editors on a new document: a supplier invoice
+    ''' with a line added by Agregar [F1] (the purchase line dialog) and a fee receipt of the natural person and works item seeded are received.</summary>
+    <Fact>
+    Public Sub FacturaYReciboDeHonorariosSeRecepcionanDesdeElMenu()
+        Dim numero = CStr(Now.Ticks Mod 10000000)
+        Try
+            Using principal As New Principal, t As New Timer With {.Interval = 200}
+                principal.Show()
+                Dim compra As Tran_Documento_Recepcion_Compra_Edit = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Documento_Recepcion_Compra_Edit"))
+                Ctl(compra, "busProveedor").Codigo = "2" : Ctl(compra, "busDocumento").Codigo = "001"
+                Ctl(compra, "txtNumeroDocumento").EditValue = numero : Ctl(compra, "txtGlosa").EditValue = "FACTURA DEL MENU"
+                ' The line dialog: an item of 100.00 (its IGV 18.00), Grabar.
+                AddHandler t.Tick, Sub()
+                                       For Each d In Application.OpenForms.OfType(Of Tran_Documento_Recepcion_Compra_No_Registrado).ToList()
+                                           Ctl(d, "busGeneral").Codigo = "E001" : Ctl(d, "busCentroCostos").Codigo = "1" : Ctl(d, "txtImporte").EditValue = 100D
+                                           Ctl(d, "btnGrabar").PerformClick()
+                                       Next
+                                   End Sub
+                t.Start()
+                Ctl(compra, "btnAgregar").PerformClick()
+                Confirmando(AddressOf compra.Grabar)
+                Dim honorario As Tran_Documento_Recepcion_Honorario_Edit = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Documento_Recepcion_Honorario_Edit"))
+                Ctl(honorario, "busProveedor").Codigo = CStr(Ejecutar("SELECT idpersona FROM persona WHERE numero_identidad = '40123456'"))
+                Ctl(honorario, "busDocumento").Codigo = "002" : Ctl(honorario, "busPartida").Codigo = "E003"
+                Ctl(honorario, "txtSerieDocumento").EditValue = "001" : Ctl(honorario, "txtNumeroDocumento").EditValue = numero
+                Ctl(honorario, "txtGlosa").EditValue = "RECIBO DEL MENU" : Ctl(honorario, "txtImporte").EditValue = 500D
+                Confirmando(AddressOf honorario.Grabar)
+            End Using
+            Assert.Equal(118D, CDec(Ejecutar("SELECT total_soles FROM documentos_recepcion_cabecera WHERE codigo_documento = '001' AND documento = @d", "@d", numero)))
+            Assert.Equal(500D, CDec(Ejecutar("SELECT total_soles FROM documentos_recepcion_cabecera WHERE codigo_documento = '002' AND documento = @d", "@d", "001-" & numero)))
+        Finally
+            Ejecutar("DELETE FROM documentos_recepcion_detalle WHERE codigo_recepcion IN (SELECT codigo_recepcion FROM documentos_recepcion_cabecera WHERE documento IN (@a, @b))",
+                     "@a", numero, "@b", "001-" & numero)
+            Ejecutar("DELETE FROM documentos_recepcion_cabecera WHERE documento IN (@a, @b)", "@a", numero, "@b", "001-" & numero)
         End Try
     End Sub
 
@@ -221,31 +276,58 @@ Public Class PantallasFinanzasTests
         Assert.Equal(80D, PorCobrar(doc).Value)
     End Sub
 
-    ''' <summary>Letras x Cobrar (307): a credit opened again and saved updates its letter (it is not issued again) and keeps the invoice it cancels
-    ''' settled in Facturación (299).</summary>
-    <Fact>
-    Public Sub CreditoReabiertoConservaSuLetra()
-        Dim doc = VentaAlCredito(40D, 15)
+    ''' <summary>A credit of one letter (numero) of 40.00 due in 15 days that cancels the invoice doc, as Letras x Cobrar (307) saves it.</summary>
+    Private Shared Function CreditoDeUnaLetra(doc As Documento_Transaccion_BE, glosa As String, numero As Integer) As Integer
         Dim letra As New Documento_Transaccion_BE With {.Codigo_Documento = Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar"), .Numero_Serie = 1,
-            .Numero_Documento = 62, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(15), .IdPersona = 15, .Tipo_Persona = 1, .Codigo_Moneda = "01",
+            .Numero_Documento = numero, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(15), .IdPersona = 15, .Tipo_Persona = 1, .Codigo_Moneda = "01",
             .Tipo_Cambio = 3.75D, .Importe_Total = 40D, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)}
-        Dim id = Credito_BL.Nuevo(New Credito_BE With {.Fecha = Today, .Importe = 40D, .Tipo_Cambio = 3.75D, .Glosa = "CREDITO REABIERTO", .Codigo_Moneda = "01",
+        Return Credito_BL.Nuevo(New Credito_BE With {.Fecha = Today, .Importe = 40D, .Tipo_Cambio = 3.75D, .Glosa = glosa, .Codigo_Moneda = "01",
             .IdPersona = 15, .Tipo_Persona = 1, .Detalles = New List(Of Credito_BE.DetalleBE)}, Nothing, Nothing, New List(Of Documento_Transaccion_BE) From {letra},
             New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = doc.IdTransaccion, .fecha = Today,
             .codigo_moneda = "01", .importe = 40D, .importe_mn = 40D, .importe_me = 10.67D, .tipo_cambio = 3.75D}})
-        Using F As New Tran_Documento_Letra_X_Cobrar_Edit With {.Id_Registro = id, .Padre = New Tran_Documento_Letra_X_Cobrar}, t As New Timer With {.Interval = 200}
-            ' The voucher's print dialog that follows the save is closed without printing.
+    End Function
+
+    ''' <summary>Grabar of the credit opened again: the voucher's print dialog that follows the save is closed without printing.</summary>
+    Private Shared Sub GrabarCredito(F As Tran_Documento_Letra_X_Cobrar_Edit)
+        Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
                                    For Each v In Application.OpenForms.OfType(Of Tran_Voucher_Imprimir).ToList()
                                        v.Close()
                                    Next
                                End Sub
-            F.Show()
             t.Start()
             Confirmando(AddressOf F.Grabar)
         End Using
+    End Sub
+
+    ''' <summary>Letras x Cobrar (307): a credit opened again and saved updates its letter (it is not issued again) and keeps the invoice it cancels
+    ''' settled in Facturación (299).</summary>
+    <Fact>
+    Public Sub CreditoReabiertoConservaSuLetra()
+        Dim doc = VentaAlCredito(40D, 15)
+        Dim id = CreditoDeUnaLetra(doc, "CREDITO REABIERTO", 62)
+        Using F As New Tran_Documento_Letra_X_Cobrar_Edit With {.Id_Registro = id, .Padre = New Tran_Documento_Letra_X_Cobrar}
+            F.Show()
+            GrabarCredito(F)
+        End Using
         Assert.Equal(1L, CLng(Ejecutar("SELECT COUNT(*) FROM credito_documento WHERE idcredito = @c", "@c", id)))
         Assert.Null(PorCobrar(doc))
+    End Sub
+
+    ''' <summary>Letras x Cobrar (307): a credit opened again and split into two letters is saved with a voucher of its two letters as the screen
+    ''' recalculated them (not as first saved), of the letters' document type, that balances in soles and dollars.</summary>
+    <Fact>
+    Public Sub CreditoReabiertoAsientaSusNuevasLetras()
+        Dim id = CreditoDeUnaLetra(VentaAlCredito(40D, 15), "CREDITO EN DOS LETRAS", 63)
+        Using F As New Tran_Documento_Letra_X_Cobrar_Edit With {.Id_Registro = id, .Padre = New Tran_Documento_Letra_X_Cobrar}
+            F.Show()
+            Ctl(F, "spCuota").EditValue = 2
+            GrabarCredito(F)
+        End Using
+        Dim idv = Ejecutar("SELECT idvoucher FROM credito WHERE idcredito = @c", "@c", id)
+        Assert.Equal("N", CStr(Ejecutar("SELECT asiento_descuadrado FROM voucher WHERE idvoucher = @v", "@v", idv)))
+        Assert.Equal(2L, CLng(Ejecutar("SELECT COUNT(*) FROM voucher_detalle WHERE idvoucher = @v AND dh = 'D' AND importe_soles = 20 AND codigo_documento = @d",
+                                       "@v", idv, "@d", Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar"))))
     End Sub
 
     ''' <summary>An Ecuador retention counts once, in the receivables (298) and in Facturación (299), also when it is corrected in Retenciones (308).</summary>
