@@ -28,7 +28,8 @@ Public Class DocumentoVenta_BL
         "d.flag_consignacion, d.flag_dscto_preferencial, d.idliquidacion, COALESCE(d.codigo_unimed_sunat, 'NIU') AS codigo_unimed_sunat, d.codigogs1 AS codigoGS1, " &
         "p.codigo_padre, COALESCE(p.codigo_amarre, '') AS codigo_amarre, p.flag_no_kardex, p.flag_donacion, p.codigotemporada AS TemporadaIdItem, 0 AS TipoCompraIdItem, d.precio_unitario_real AS Precio, " &
         "CAST(0 AS numeric(18,4)) AS Oferta, d.porcentaje_descuento AS Dscto, d.porcentaje_descuento, d.porcentaje_descuento AS porc_descuento_back, CAST('N' AS varchar(1)) AS flag_dscto, " &
-        "d.costo_unitario AS costo_movimientod, d.costo_unitario AS costo_unitariod, CASE WHEN d.flag_inafecto = 'S' THEN '0' ELSE '1' END AS flag_igv, CAST(0 AS numeric(18,4)) AS stock, CAST(0 AS numeric(18,4)) AS stock_fecha, " &
+        "d.costo_unitario AS costo_movimientod, COALESCE((SELECT ROUND(x.costo_movimientod / NULLIF(x.cantidad, 0), 6) FROM kardex k JOIN detalle_kardex x ON x.idkardex = k.idkardex " &
+        "WHERE k.idtransaccion = d.idtransaccion AND k.codigo_estado <> '05' AND x.codigo_producto = d.codigo_producto LIMIT 1), 0) AS costo_unitariod, CASE WHEN d.flag_inafecto = 'S' THEN '0' ELSE '1' END AS flag_igv, CAST(0 AS numeric(18,4)) AS stock, CAST(0 AS numeric(18,4)) AS stock_fecha, " &
         "CAST('NO' AS varchar(2)) AS ""En Oferta"", CAST(0 AS numeric(18,2)) AS ImporteDscto, CAST('' AS varchar(250)) AS glosa_descuento1, CAST('' AS varchar(250)) AS glosa_descuento2, " &
         "0 AS P_2X1, 0 AS P_3X1, 0 AS P_4X1, 0 AS P_3X2, 0 AS P_4X2, 0 AS P_4X3, CAST(0 AS numeric(18,2)) AS total_afecto, CAST(0 AS numeric(18,2)) AS total_inafecto, CAST(NULL AS varchar(1)) AS PrecioEditado, " &
         "CAST('' AS varchar(2)) AS PRO_2x1, CAST('' AS varchar(2)) AS PRO_3x1, CAST('' AS varchar(2)) AS PRO_3x2, CAST('' AS varchar(2)) AS PRO_4x1, " &
@@ -94,6 +95,13 @@ Public Class DocumentoVenta_BL
                                                       "@almacen", Val(ConfigurationManager.AppSettings("idalmacen")), "@ticket", IdTicket, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
             l.Ejecutar("UPDATE cabecera_documento SET codigo_movimiento_caja = idtransaccion WHERE idtransaccion = @id", "@id", id)
             BE.Idtransaccion = id : BE.Codigo_Movimiento_Caja = id
+            ' the screens give a line no cost: it keeps the unit cost its stock exit (a credit note's return) carries, which a return takes back
+            If BE_Kardex IsNot Nothing AndAlso BE_Kardex.Detalles IsNot Nothing AndAlso BE.Detalles IsNot Nothing Then
+                For Each d In BE.Detalles.Where(Function(x) x.Costo_Unitario = 0)
+                    Dim k = BE_Kardex.Detalles.FirstOrDefault(Function(x) x.Codigo_Producto = d.Codigo_Producto)
+                    If k IsNot Nothing Then d.Costo_Unitario = k.Costo_Movimiento
+                Next
+            End If
             GrabarLineas(l, BE, id)
             GrabarMovimientos(l, BE, BE_Cuotas, id)
             Dim doc = BE.Documento

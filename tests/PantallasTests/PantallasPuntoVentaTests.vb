@@ -247,10 +247,15 @@ Public Class PantallasPuntoVentaTests
     End Sub
 
     ''' <summary>The credit note of a sale (VentaRapidaNuevaNCLocal opened with the sale): the customer's panel, its lines and the four kinds
-    ''' of note; a quantity refused, then a valid one; Imprimir records the note against the sale.</summary>
+    ''' of note; a quantity refused, then a valid one; Imprimir records the note against the sale, and the goods come back into stock at the
+    ''' cost the sale's exit took them out at (the sale's line kept no cost, so the return came in at 0).</summary>
     <Fact>
     Public Sub Nota_de_credito_de_una_venta_muestra_sus_lineas_y_se_graba()
-        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
+        ' the stock exit as the quick sale's Grabar_Kardex gives it: the product's unit cost in soles and dollars
+        Dim salida As New Kardex_BE With {.IdAlmacen = 1, .Fecha = Today, .Codigo_Documento = "PS", .Codigo_Moneda = "01", .IdMovimiento = 2,
+            .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Secuencia = 1, .Fecha = Today, .Codigo_Producto = Venta.Producto, .Cantidad = 1,
+                .Costo_Movimiento = 10, .Costo_MovimientoD = 2.5D, .flag_consignacion = ""}}}
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), salida, Nothing)
         Using mdi As New Form With {.IsMdiContainer = True}, pantalla As New VentaRapidaNuevaNCLocal With {.Idtransaccion = id}
             mdi.Show()
             pantalla.MdiParent = mdi
@@ -283,6 +288,9 @@ Public Class PantallasPuntoVentaTests
         Assert.Contains(documento, File.ReadAllText(ticket.FullName))
         ' The sale's line keeps what was returned, so it can't be returned twice.
         Assert.Equal(1D, CDec(Ejecutar("SELECT cantidad_devuelta FROM detalle_documento WHERE idtransaccion = @id", "@id", id)))
+        Dim entrada = TelviZo.BusinessLogic.Kardex_BL.traerDetallePorDocVenta(Ejecutar("SELECT idtransaccion FROM cabecera_documento WHERE idtransaccion_referencia = @id", "@id", id)).Rows(0)
+        Assert.Equal(10D, CDec(entrada("costo_movimiento")))
+        Assert.Equal(2.5D, CDec(entrada("costo_movimientod")))
     End Sub
 
     ''' <summary>The advance deposited at a register (IngresoCaja, as DepositosGarantiasEdit opens it): saved, then its receipt goes to the
