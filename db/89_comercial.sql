@@ -8,6 +8,10 @@ ALTER TABLE mb_demo.pedido ADD COLUMN IF NOT EXISTS idinterface_pedido int DEFAU
 
 INSERT INTO mb_demo.almacen (idalmacen, almacen, abreviado, codigo_almacen, idempresa, idsucursal, flag_ecommerce) VALUES
     (91, 'ALMACEN ON WEB', 'WEB', '91', 1, 2, 'S') ON CONFLICT DO NOTHING;
+-- A customer's order (PedidosEdit) lists these warehouses, and its TRF de puts in Almacén the distribution centre's warehouse
+-- named by sys_parametro_net; that one is listed too, so Almacén shows it.
+UPDATE mb_demo.almacen SET flag_ecommerce = 'S'
+    WHERE idalmacen IN (SELECT CAST(valor AS int) FROM mb_demo.sys_parametro_net WHERE nombre LIKE 'ALMACEN CENTRO DE DISTRIBUCION%');
 INSERT INTO mb_demo.almacen_empresa (idalmacen, idempresa) SELECT 91, 1 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.almacen_empresa WHERE idalmacen = 91);
 INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT 91, m.idmovimiento FROM mb_demo.almacen_movimiento m
     WHERE NOT EXISTS (SELECT 1 FROM mb_demo.almacen_movimiento_almacen x WHERE x.idalmacen = 91);

@@ -287,6 +287,19 @@ Public Class PantallasComercialPedidosTests
     End Sub
 
     <Fact>
+    Public Sub PedidosEditMayoristaTomaElAlmacenDeCadaTransferenciaQueOfrece()
+        For Each trf As DataRow In New Interfaces_BL().traerInterfaces3().Rows
+            Using pantalla As New PedidosEdit
+                pantalla.Show()
+                Ctl(pantalla, "cbPedidoTipo").EditValue = 1
+                Ctl(pantalla, "cboTRF").EditValue = trf("idinterfaces")
+                ' Almacén showed nothing: TELAS gives no warehouse, and the distribution centre's was not among those listed.
+                Assert.NotEqual("", CStr(Ctl(pantalla, "cbAlmacen").Text))
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ManClienteEditNoPideCumpleanosAUnaEmpresa()
         Using pantalla As New Man_Cliente_Edit With {.Id_Registro = 15}
             pantalla.Show()
