@@ -11,6 +11,8 @@ Partial Public Class PedidosEdit
         cbPedidoTipo.Enabled = Valor
         If ClienteP = 0 Then cboAgencia3.Enabled = Valor
         If ClienteP = 0 Then cboAgencia.Enabled = Valor
+        ' The warehouse is cleared below, and with it the transfer that set it, so that choosing it again sets the warehouse.
+        If Valor And ClienteP = 0 Then cboTRF.EditValue = Nothing
         cboTRF.Enabled = Valor
         chCanjeLetras.Enabled = Valor
 

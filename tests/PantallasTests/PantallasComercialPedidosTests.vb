@@ -291,6 +291,8 @@ Public Class PantallasComercialPedidosTests
         For Each trf As DataRow In New Interfaces_BL().traerInterfaces3().Rows
             Using pantalla As New PedidosEdit
                 pantalla.Show()
+                ' Chosen before the type, which clears the warehouse: it stayed chosen, so choosing it again set no warehouse.
+                Ctl(pantalla, "cboTRF").EditValue = trf("idinterfaces")
                 Ctl(pantalla, "cbPedidoTipo").EditValue = 1
                 Ctl(pantalla, "cboTRF").EditValue = trf("idinterfaces")
                 ' Almacén showed nothing: TELAS gives no warehouse, and the distribution centre's was not among those listed.
