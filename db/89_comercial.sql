@@ -33,3 +33,8 @@ INSERT INTO mb_demo.persona_tipo (idpersona, tipo) VALUES (774, 1) ON CONFLICT D
 INSERT INTO mb_demo.persona_local (idpersona, secuencia, agencia, direccion, codigo, idalmacen, departamento, provincia, distrito, zona, idagencia, idzona, ubigeo) VALUES
     (774, 1, 'TORTEVEX SAN ISIDRO', 'AV. JAVIER PRADO 2000, SAN ISIDRO', '001', 2, 'LIMA', 'LIMA', 'SAN ISIDRO', 'LIMA SUR', '1', '2', '150131'),
     (774, 2, 'TORTEVEX MIRAFLORES', 'AV. LARCO 500, MIRAFLORES', '002', 0, 'LIMA', 'LIMA', 'MIRAFLORES', 'LIMA SUR', '1', '2', '150122') ON CONFLICT DO NOTHING;
+-- The demo customer (CLIENTE DEMO S.A.C., 15) has the delivery place and the price list (wholesale channel, distributor price) that a
+-- wholesale order (PedidosEdit) requires: with none it stopped at Dir. Entrega, and its lines found no list.
+INSERT INTO mb_demo.persona_local (idpersona, secuencia, agencia, direccion, departamento, provincia, distrito, zona, idagencia, idzona, ubigeo) VALUES
+    (15, 1, 'CLIENTE DEMO SAN ISIDRO', 'AV. JAVIER PRADO 1234, SAN ISIDRO', 'LIMA', 'LIMA', 'SAN ISIDRO', 'LIMA SUR', '1', '2', '150131') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.persona_canal (idpersona, idcanal, idlista, idprecio) SELECT 15, 1, 1, 2 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.persona_canal WHERE idpersona = 15);

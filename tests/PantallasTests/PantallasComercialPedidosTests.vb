@@ -302,6 +302,39 @@ Public Class PantallasComercialPedidosTests
     End Sub
 
     <Fact>
+    Public Sub PedidosEditGrabaUnPedidoMayoristaDelClienteDemo()
+        Dim BE As Pedidos_BE = Nothing
+        Try
+            Using padre As New Pedidos, pantalla As New PedidosEdit With {.Padre = padre}
+                pantalla.Show()
+                Ctl(pantalla, "cboAuxiliar").Codigo = 15
+                ' The demo customer had no delivery place (Debe seleccionar Dir. Entrega.) and no price list for the lines Agregar picks.
+                Ctl(pantalla, "cboAgencia3").EditValue = DirectCast(Ctl(pantalla, "cboAgencia3").Properties.DataSource, DataTable).Rows(0)("SECUENCIA")
+                Assert.Equal(1, CInt(Ctl(pantalla, "cboAuxiliar").Tabla.Rows(0)("idlista")))
+                Ctl(pantalla, "cbFormaPago").EditValue = "001"
+                Ctl(pantalla, "cboVendedor").Codigo = 1
+                Ctl(pantalla, "cbPedidoTipo").EditValue = 1
+                Ctl(pantalla, "cboTRF").EditValue = 1
+                Dim tb = New Pedidos_BL().traerDetallePorId(0).Clone()
+                tb.Rows.Add(tb.NewRow())
+                For Each c As DataColumn In tb.Columns
+                    If c.DataType Is GetType(Decimal) Then tb.Rows(0)(c) = 0D Else If c.DataType Is GetType(String) Then tb.Rows(0)(c) = "N" Else If c.DataType Is GetType(Integer) Then tb.Rows(0)(c) = 0
+                Next
+                tb.Rows(0)("codigo_producto") = "1000100001" : tb.Rows(0)("cantidad") = 1D : tb.Rows(0)("precio_unitario") = 69.9D : tb.Rows(0)("importe_total") = 69.9D
+                pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+                pantalla.guardar()
+                BE = DirectCast(pantalla.GetType().GetField("BE", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), Pedidos_BE)
+            End Using
+            Assert.Equal("15/1/150131", Ejecutar("SELECT idpersona || '/' || idpersona_local || '/' || ubigeo_torbetor FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO))
+        Finally
+            If BE IsNot Nothing Then
+                Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+                Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            End If
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ManClienteEditNoPideCumpleanosAUnaEmpresa()
         Using pantalla As New Man_Cliente_Edit With {.Id_Registro = 15}
             pantalla.Show()
