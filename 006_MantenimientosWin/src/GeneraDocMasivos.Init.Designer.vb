@@ -483,6 +483,8 @@ Partial Class GeneraDocMasivos
         Me.LabelControl17.Text = "Neto :"
         Me.txtImporteNeto.Location = New System.Drawing.Point(52, 614)
         Me.txtImporteNeto.Name = "txtImporteNeto"
+        Me.txtImporteNeto.Properties.DisplayFormat.FormatString = "n2"
+        Me.txtImporteNeto.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.txtImporteNeto.Size = New System.Drawing.Size(100, 22)
         Me.LabelControl16.Location = New System.Drawing.Point(170, 617)
         Me.LabelControl16.Name = "LabelControl16"
@@ -490,6 +492,8 @@ Partial Class GeneraDocMasivos
         Me.LabelControl16.Text = "Descuento :"
         Me.txtImporteDescuento.Location = New System.Drawing.Point(240, 614)
         Me.txtImporteDescuento.Name = "txtImporteDescuento"
+        Me.txtImporteDescuento.Properties.DisplayFormat.FormatString = "n2"
+        Me.txtImporteDescuento.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.txtImporteDescuento.Size = New System.Drawing.Size(100, 22)
         Me.LabelControl15.Location = New System.Drawing.Point(358, 617)
         Me.LabelControl15.Name = "LabelControl15"
@@ -497,6 +501,8 @@ Partial Class GeneraDocMasivos
         Me.LabelControl15.Text = "I.G.V. :"
         Me.txtImporteImpuesto.Location = New System.Drawing.Point(400, 614)
         Me.txtImporteImpuesto.Name = "txtImporteImpuesto"
+        Me.txtImporteImpuesto.Properties.DisplayFormat.FormatString = "n2"
+        Me.txtImporteImpuesto.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.txtImporteImpuesto.Size = New System.Drawing.Size(100, 22)
         Me.LabelControl13.Location = New System.Drawing.Point(518, 617)
         Me.LabelControl13.Name = "LabelControl13"
@@ -504,6 +510,8 @@ Partial Class GeneraDocMasivos
         Me.LabelControl13.Text = "Total :"
         Me.txtImporteTotal.Location = New System.Drawing.Point(560, 614)
         Me.txtImporteTotal.Name = "txtImporteTotal"
+        Me.txtImporteTotal.Properties.DisplayFormat.FormatString = "n2"
+        Me.txtImporteTotal.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.txtImporteTotal.Size = New System.Drawing.Size(100, 22)
         ' Containers of the lost layout that hold nothing here.
         Me.GroupControl1.Name = "GroupControl1"
