@@ -264,6 +264,11 @@ Public Class PantallasPuntoVentaTests
             Assert.Equal(4, Ctl(pantalla, "rgTipoNotaCredito").Properties.Items.Count)
             Dim lineas As DataTable = Ctl(pantalla, "GridControl1").DataSource
             Assert.Equal(Venta.Producto, lineas.Rows(0)("codigo_producto"))
+            ' Its Ok cell (a column with no editor of its own, which the screen's CustomRowCellEdit unlocks) opens to the user's tick.
+            Dim filas = DirectCast(Ctl(pantalla, "GridControl1"), Control).Controls.OfType(Of DataGridView)().Single()
+            filas.CurrentCell = filas.Rows(0).Cells(0)
+            Assert.True(filas.BeginEdit(True))
+            filas.CancelEdit()
             Dim vista = Ctl(pantalla, "GridView2")
             vista.FocusedRowHandle = 0
             ' A quantity above the balance is refused; the valid one typed after it is valued.

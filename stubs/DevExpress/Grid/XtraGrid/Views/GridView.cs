@@ -243,7 +243,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         /// <summary>Asks CustomRowCellEdit which editor a cell uses (its ReadOnly stops editing).</summary>
         internal DevExpress.XtraEditors.Repository.RepositoryItem GetCellEditor(int rowHandle, GridColumn column)
         {
-            var e = new CustomRowCellEditEventArgs(rowHandle, column, column.ColumnEdit);
+            // A column with no editor of its own has its type's default one, as in the grid it stands in for (handlers set its ReadOnly).
+            var e = new CustomRowCellEditEventArgs(rowHandle, column, column.ColumnEdit ?? new DevExpress.XtraEditors.Repository.RepositoryItem());
             CustomRowCellEdit?.Invoke(this, e);
             return e.RepositoryItem;
         }
