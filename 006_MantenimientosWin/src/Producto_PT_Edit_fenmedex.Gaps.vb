@@ -119,6 +119,13 @@ Partial Public Class Producto_PT_Edit_fenmedex
             listC.Add(c)
         End If
 
+        ' The Grupo box (COORDINADO) that validar requires.
+        If Val(cboCoordinado.Codigo) > 0 Then
+            c = New Producto_BE.CaracteristicasBE
+            c.Iditem = cboCoordinado.Codigo
+            listC.Add(c)
+        End If
+
         If Val(cboEmpaque.Codigo) > 0 Then
             c = New Producto_BE.CaracteristicasBE
             c.Iditem = cboEmpaque.Codigo

@@ -104,7 +104,8 @@ Public Class PantallasOtrasTests
     End Sub
 
     ''' <summary>The product editors of Mestizo (ProductoEdit_Exit) and Fenmedex (Producto_PT_Edit_fenmedex) save a new product with an
-    ''' item of the characteristic their finder requires, Modelo (MODELOS) and Grupo (COORDINADO): those finders listed nothing (issue 69 item 4).</summary>
+    ''' item of the characteristic their finder requires, Modelo (MODELOS) and Grupo (COORDINADO): those finders listed nothing (issue 69 item 4),
+    ''' and the Fenmedex product did not keep the Grupo it requires.</summary>
     <Fact>
     Public Sub EditoresDeOtrasCredencialesGrabanConElItemQueExigen()
         Dim sufijo = (DateTime.Now.Ticks Mod 100000).ToString(), exit_ = "EX" & sufijo, fen = "FX" & sufijo
@@ -130,6 +131,8 @@ Public Class PantallasOtrasTests
             Assert.Equal(primero("MODELOS"), Ejecutar("SELECT x.iditem FROM producto_caracteristica x JOIN caracteristica c ON c.idcaracteristica = x.idcaracteristica " &
                                                       "WHERE x.codigo_producto = @c AND c.identificador = 'MODELOS'", "@c", exit_).ToString())
             Assert.Equal("POLO FENMEDEX", Ejecutar("SELECT producto FROM producto WHERE codigo_producto = @c", "@c", fen))
+            Assert.Equal(primero("COORDINADO"), Ejecutar("SELECT x.iditem FROM producto_caracteristica x JOIN caracteristica c ON c.idcaracteristica = x.idcaracteristica " &
+                                                         "WHERE x.codigo_producto = @c AND c.identificador = 'COORDINADO'", "@c", fen).ToString())
         Finally
             BorrarTela(exit_)
             BorrarTela(fen)
