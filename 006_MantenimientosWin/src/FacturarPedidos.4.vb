@@ -452,7 +452,7 @@ Partial Public Class FacturarPedidos
             busAlmacen.EditValue = gvPrincipal.GetFocusedRowCellValue("idalmacen")
 
             If Not gvPrincipal.GetFocusedRowCellValue("idvendedor").ToString = "" Then
-                cboVendedor.Codigo = 2154
+                cboVendedor.Codigo = gvPrincipal.GetFocusedRowCellValue("idvendedor").ToString
             End If
 
             busDocumento.Codigo = gvPrincipal.GetFocusedRowCellValue("codigo_documento_generar")

@@ -11,32 +11,30 @@ Public Class PantallasComercialPedidosTests
         Entorno.Iniciar()
     End Sub
 
-    ''' <summary>Opens the approved web order in FacturarPedidos, serves the quantities given (Nothing: what is offered) and invoices them
+    ''' <summary>Picks the approved web order in the open FacturarPedidos, serves the quantities given (Nothing: what is offered) and invoices them
     ''' as the document given against a guide (Nothing: the order's document to generate with its default motive); gives the lines offered.</summary>
-    Private Shared Function Facturar(idpedido As Integer, documento As String, ParamArray atender() As Object) As DataTable
-        Using pantalla As New FacturarPedidos
-            pantalla.Show()
-            Ctl(pantalla, "cbAlmacen").EditValue = "91"   ' the web warehouse whose orders are listed (Buscar asks for it; saving lists them again)
-            Dim tb = New Pedidos_BL().TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & idpedido)
-            pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
-            Ctl(pantalla, "gcPrincipal").DataSource = tb
-            pantalla.verDetalle()
-            Esperar(Function() Ctl(pantalla, "gvDetalle").RowCount > 0)
-            Dim det = DirectCast(pantalla.GetType().GetField("TBDet", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable).Copy()
-            For i = 0 To atender.Length - 1
-                If atender(i) IsNot Nothing Then Ctl(pantalla, "gvDetalle").SetRowCellValue(i, "atender_ahora", atender(i))
-            Next
-            If documento IsNot Nothing Then
-                Ctl(pantalla, "busDocumento").Codigo = documento
-                Ctl(pantalla, "cboMotivo").EditValue = "02"
-            End If
-            ' Totals are shown to the cent (207.90 with IGV included is 176.19 + 31.71, not 176.1864...).
-            det.ExtendedProperties("neto") = Ctl(pantalla, "txtImporteNeto").Text
-            Ctl(pantalla, "cbFormaPago").EditValue = "001"
-            pantalla.Grabar_Venta()
-            Terminado(Ctl(pantalla, "hiloDatos"))
-            Return det
-        End Using
+    Private Shared Function Facturar(pantalla As FacturarPedidos, idpedido As Integer, documento As String, ParamArray atender() As Object) As DataTable
+        pantalla.Show()
+        Ctl(pantalla, "cbAlmacen").EditValue = "91"   ' the web warehouse whose orders are listed (Buscar asks for it; saving lists them again)
+        Dim tb = New Pedidos_BL().TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & idpedido)
+        pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+        Ctl(pantalla, "gcPrincipal").DataSource = tb
+        pantalla.verDetalle()
+        Terminado(Ctl(pantalla, "BackgroundWorker1"))
+        Dim det = DirectCast(pantalla.GetType().GetField("TBDet", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable).Copy()
+        For i = 0 To atender.Length - 1
+            If atender(i) IsNot Nothing Then Ctl(pantalla, "gvDetalle").SetRowCellValue(i, "atender_ahora", atender(i))
+        Next
+        If documento IsNot Nothing Then
+            Ctl(pantalla, "busDocumento").Codigo = documento
+            Ctl(pantalla, "cboMotivo").EditValue = "02"
+        End If
+        ' Totals are shown to the cent (207.90 with IGV included is 176.19 + 31.71, not 176.1864...).
+        det.ExtendedProperties("neto") = Ctl(pantalla, "txtImporteNeto").Text
+        Ctl(pantalla, "cbFormaPago").EditValue = "001"
+        pantalla.Grabar_Venta()
+        Terminado(Ctl(pantalla, "hiloDatos"))
+        Return det
     End Function
 
     <Fact>
@@ -50,14 +48,17 @@ Public Class PantallasComercialPedidosTests
         BL.envioAprobacion(BE.IDPEDIDO, "ADMIN")
         BL.aprobarPedido(BE.IDPEDIDO, 0)
         Try
-            ' One unit of the first line and the whole second line: the order is partly served.
-            Facturar(BE.IDPEDIDO, "001", 1D, Nothing)
-            Assert.Equal("37", Ejecutar("SELECT codigo_estado FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO))
-            ' Offered again with only what is left, then invoiced: served in full, it leaves the list.
-            Dim det = Facturar(BE.IDPEDIDO, "001")
-            Assert.Equal({2D, 0D}, det.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("atender_ahora"))).ToArray())
-            Assert.Equal("10", Ejecutar("SELECT codigo_estado FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO))
-            Assert.Equal(0, BL.TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & BE.IDPEDIDO).Rows.Count)
+            Using pantalla As New FacturarPedidos
+                ' One unit of the first line and the whole second line: the order is partly served.
+                Facturar(pantalla, BE.IDPEDIDO, "001", 1D, Nothing)
+                Assert.Equal("37", Ejecutar("SELECT codigo_estado FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO))
+                ' Offered again with only what is left, then invoiced from the same screen (the order's seller, none, was a fixed 2154 that
+                ' the seller finder emptied, so the second invoice stopped on "" to Integer): served in full, it leaves the list.
+                Dim det = Facturar(pantalla, BE.IDPEDIDO, "001")
+                Assert.Equal({2D, 0D}, det.Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("atender_ahora"))).ToArray())
+                Assert.Equal("10", Ejecutar("SELECT codigo_estado FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO))
+                Assert.Equal(0, BL.TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & BE.IDPEDIDO).Rows.Count)
+            End Using
         Finally
             Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", BE.IDPEDIDO)
             Ejecutar("DELETE FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
@@ -78,7 +79,9 @@ Public Class PantallasComercialPedidosTests
         BL.aprobarPedido(BE.IDPEDIDO, 0)
         Try
             ' The receipt's default motive (VENTA, it had none) sells from stock: the goods leave the web warehouse on a guide.
-            Assert.Equal("176.19", Facturar(BE.IDPEDIDO, Nothing).ExtendedProperties("neto"))
+            Using pantalla As New FacturarPedidos
+                Assert.Equal("176.19", Facturar(pantalla, BE.IDPEDIDO, Nothing).ExtendedProperties("neto"))
+            End Using
             Dim idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
             Assert.Equal("003 207.90", Ejecutar("SELECT codigo_documento || ' ' || importe_total FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt))
             Assert.Equal(3D, CDec(Ejecutar("SELECT d.cantidad FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idtransaccion = @t AND k.codigo_documento = '005' AND k.idalmacen = 91", "@t", idt)))
