@@ -172,7 +172,7 @@ Public Class Documento_Transaccion_BL
             Datos.Ejecutar("UPDATE cabecera_documento SET idkardex = @k WHERE idtransaccion = @id", "@k", BE.IdKardex, "@id", BE.IdTransaccion)
             ' The goods exit made by the invoice is invoiced with it: no guide left to invoice.
             Datos.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = cantidad WHERE idkardex = @k", "@k", BE.IdKardex)
-            Datos.Ejecutar(Pedidos_BL.Estado & "(SELECT idpedido FROM detalle_kardex WHERE idkardex = @k)", "@k", BE.IdKardex)
+            Datos.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", BE.IdKardex)
         End If
         Return BE.IdTransaccion
     End Function

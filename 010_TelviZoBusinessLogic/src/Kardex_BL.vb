@@ -175,7 +175,7 @@ Public Class Kardex_BL
             Next
             If BEVou IsNot Nothing Then l.Ejecutar("UPDATE kardex SET flag_voucher = 'S' WHERE idkardex = @k", "@k", BE.IdKardex)
             ' The orders its lines serve (a guide of GuiasPedidos) are served by it, invoiced or not.
-            l.Ejecutar(Pedidos_BL.Estado & "(SELECT idpedido FROM detalle_kardex WHERE idkardex = @k)", "@k", BE.IdKardex)
+            l.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", BE.IdKardex)
             l.Confirmar()
         End Using
         If EnvioMQ IsNot Nothing Then EnviarColasRabbitLog(BE.IdKardex)
@@ -240,7 +240,7 @@ Public Class Kardex_BL
             Dim aud = l.Auditar(Id(IdAuditoria), "ANULACION", CStr(If(Documento, "")))
             Saldos(l, Id(IdKardex), -1)
             Dim n = l.Ejecutar("UPDATE kardex SET codigo_estado = '05', idauditoria = @aud WHERE idkardex = @k AND codigo_estado <> '05'", "@k", Id(IdKardex), "@aud", aud)
-            l.Ejecutar(Pedidos_BL.Estado & "(SELECT idpedido FROM detalle_kardex WHERE idkardex = @k)", "@k", Id(IdKardex))
+            l.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", Id(IdKardex))
             l.Confirmar()
             Return n > 0
         End Using
@@ -453,7 +453,7 @@ Public Class Kardex_BL
                 If d.Idkardex <= 0 Then Continue For
                 l.Ejecutar("UPDATE detalle_kardex SET " & col & " = " & col & " + @c, idkardex_referencia = COALESCE(NULLIF(@ref, 0), idkardex_referencia) " &
                            "WHERE idkardex = @k AND codigo_producto = @p", "@c", d.Cantidad, "@ref", Id(IdKardex), "@k", d.Idkardex, "@p", d.Codigo_Producto)
-                l.Ejecutar(Pedidos_BL.Estado & "(SELECT idpedido FROM detalle_kardex WHERE idkardex = @k)", "@k", d.Idkardex)
+                l.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", d.Idkardex)
             Next
             l.Confirmar()
         End Using

@@ -25,6 +25,9 @@ Public Class Pedidos_BL
     Friend Const Estado As String = "UPDATE pedido SET codigo_estado = CASE WHEN NOT EXISTS (SELECT 1 FROM pedido_detalle a WHERE a.idpedido = pedido.idpedido AND a.cantidad_atendida + " & AtendidoAlmacen & " < a.cantidad) THEN '10' " &
         "WHEN EXISTS (SELECT 1 FROM pedido_detalle a WHERE a.idpedido = pedido.idpedido AND a.cantidad_atendida + " & AtendidoAlmacen & " > 0) THEN '37' ELSE '25' END WHERE codigo_estado IN ('25', '37', '10') AND idpedido IN "
 
+    ''' <summary>Estado for the orders that the lines of the warehouse document @k serve.</summary>
+    Friend Const EstadoDeKardex As String = Estado & "(SELECT idpedido FROM detalle_kardex WHERE idkardex = @k)"
+
     ' FacturarGuiasMasiva reads the unit price by position, as the fifth column.
     Private Const Detalle As String = "SELECT a.idpedido, a.secuencia, a.codigo_padre, a.codigo_producto, a.precio_unitario, COALESCE(a.producto, pr.producto) AS producto, COALESCE(a.sku_cliente, '') AS sku_cliente, " &
         "a.cantidad, a.cantidad_atendida, " & AtendidoAlmacen & " AS atendido_almacen, a.precio_bruto, a.precio_publico, a.porcentaje_descuento, a.descuento, " &
