@@ -103,8 +103,9 @@ INSERT INTO mb_demo.trabajador (idpersona, secuencia, fecha_ingreso, idarea, idc
 INSERT INTO mb_demo.personas_horarios (idpersona, codigo_horario, dni) VALUES (3, 1, 12345678);
 INSERT INTO mb_demo.reloj (idreloj, reloj, idsucursal) VALUES (1, 'RELOJ PRINCIPAL', 1);
 
--- The demo business customer's seller, whom the sales screens that take the customer's own seller (the Ecuador sale) fill in.
-INSERT INTO mb_demo.persona_vendedor (idpersona, idvendedor) VALUES (15, 1) ON CONFLICT DO NOTHING;
+-- The customers' sellers, whom the sales screens that take the customer's own seller (the Ecuador sale) fill in: the demo business
+-- customer's and the walk-in customer's (CLIENTES VARIOS); TORTEVEX's is with the customer in 89_comercial.sql.
+INSERT INTO mb_demo.persona_vendedor (idpersona, idvendedor) VALUES (15, 1), (1, 3) ON CONFLICT DO NOTHING;
 
 -- A natural person who bills services by fee receipt (recibo por honorarios): the fee receipt's editor lists only suppliers who are natural persons.
 INSERT INTO mb_demo.persona (persona, apellido_paterno, apellido_materno, nombres, tipo_identidad, numero_identidad, direccion, flag_pnatural, flag_multiple, codigo_forpag)

@@ -22,10 +22,13 @@ CREATE TABLE IF NOT EXISTS mb_demo.plantilla (
 CREATE TABLE IF NOT EXISTS torberio_queue.cola_ejecucion (maquina varchar(100) PRIMARY KEY, estado varchar(1), fecha timestamp);
 -- The template that the seeded sales series print through (RptDocumentoVenta's layout as the report designer saves it): the
 -- Ecuador sale's Imprimir (Tran_Documento_Venta_Ecuador_Edit) and the mass printing write the series' archivo to a file and load it.
+-- It binds the fields that both sales' Imprimir fill (Tran_Documento_Venta_Edit's too, which prints the same series): the Ecuador
+-- sale gives no payment form, currency symbol, header glosa or unit, and gives a line's product as producto (its descripcion is
+-- the line's glosa), where the Peruvian sale gives it as descripcion; hence the description joins the two.
 INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
 SELECT 1, 'DOCUMENTO DE VENTA', $$<?xml version="1.0" encoding="utf-8"?>
 <XtraReport DataMember="" Landscape="false" DisplayName="Documento de venta">
-  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="180">
+  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="120">
     <Control Type="XRLabel" Name="lbTitulo" Text="Documento de venta" Visible="true" X="0" Y="0" Width="650" Height="20" />
     <Control Type="XRLabel" Name="" Text="Nro documento:" Visible="true" X="0" Y="20" Width="200" Height="20" />
     <Control Type="XRLabel" Name="lb_nro_documento" Text="" Visible="true" X="200" Y="20" Width="450" Height="20">
@@ -47,25 +50,13 @@ SELECT 1, 'DOCUMENTO DE VENTA', $$<?xml version="1.0" encoding="utf-8"?>
     <Control Type="XRLabel" Name="lb_cliente_direccion" Text="" Visible="true" X="200" Y="100" Width="450" Height="20">
       <Binding Property="Text" Member="cliente_direccion" Format="" Parameter="" />
     </Control>
-    <Control Type="XRLabel" Name="" Text="Forma pago:" Visible="true" X="0" Y="120" Width="200" Height="20" />
-    <Control Type="XRLabel" Name="lb_forma_pago" Text="" Visible="true" X="200" Y="120" Width="450" Height="20">
-      <Binding Property="Text" Member="forma_pago" Format="" Parameter="" />
-    </Control>
-    <Control Type="XRLabel" Name="" Text="Simbolo moneda:" Visible="true" X="0" Y="140" Width="200" Height="20" />
-    <Control Type="XRLabel" Name="lb_simbolo_moneda" Text="" Visible="true" X="200" Y="140" Width="450" Height="20">
-      <Binding Property="Text" Member="simbolo_moneda" Format="" Parameter="" />
-    </Control>
-    <Control Type="XRLabel" Name="" Text="Glosa:" Visible="true" X="0" Y="160" Width="200" Height="20" />
-    <Control Type="XRLabel" Name="lb_glosa" Text="" Visible="true" X="200" Y="160" Width="450" Height="20">
-      <Binding Property="Text" Member="glosa" Format="" Parameter="" />
-    </Control>
   </Control>
   <Control Type="PageHeaderBand" Name="PageHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="20">
     <Control Type="XRTable" Name="tbTitulos" Text="" Visible="true" X="0" Y="0" Width="650" Height="20">
       <Control Type="XRTableRow" Name="" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
         <Control Type="XRTableCell" Name="" Text="Codigo producto" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
         <Control Type="XRTableCell" Name="" Text="Descripcion" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
-        <Control Type="XRTableCell" Name="" Text="Unidad medida" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
+        <Control Type="XRTableCell" Name="" Text="% Dscto" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
         <Control Type="XRTableCell" Name="" Text="Cantidad" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
         <Control Type="XRTableCell" Name="" Text="Pu" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
         <Control Type="XRTableCell" Name="" Text="Importe" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1" />
@@ -79,10 +70,10 @@ SELECT 1, 'DOCUMENTO DE VENTA', $$<?xml version="1.0" encoding="utf-8"?>
           <Binding Property="Text" Member="codigo_producto" Format="" Parameter="" />
         </Control>
         <Control Type="XRTableCell" Name="cell_descripcion" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
-          <Binding Property="Text" Member="descripcion" Format="" Parameter="" />
+          <Expression Event="BeforePrint" Property="Text" Value="[descripcion] + [producto]" />
         </Control>
-        <Control Type="XRTableCell" Name="cell_unidad_medida" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
-          <Binding Property="Text" Member="unidad_medida" Format="" Parameter="" />
+        <Control Type="XRTableCell" Name="cell_porc_dscto" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
+          <Binding Property="Text" Member="porc_dscto" Format="" Parameter="" />
         </Control>
         <Control Type="XRTableCell" Name="cell_cantidad" Text="" Visible="true" X="0" Y="0" Width="0" Height="0" Weight="1">
           <Binding Property="Text" Member="cantidad" Format="" Parameter="" />

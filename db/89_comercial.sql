@@ -29,6 +29,8 @@ ALTER TABLE mb_demo.persona_local ADD COLUMN IF NOT EXISTS codigo varchar(20), A
 INSERT INTO mb_demo.persona (idpersona, persona, tipo_identidad, numero_identidad, direccion, flag_pnatural, flag_multiple, codigo_forpag) VALUES
     (774, 'TORTEVEX S.A.', '01', '20100070970', 'AV. PETIT THOUARS 4350, MIRAFLORES', 'N', 'N', '003') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.persona_tipo (idpersona, tipo) VALUES (774, 1) ON CONFLICT DO NOTHING;
+-- Its seller, whom the Ecuador sale takes with the customer (with none, Grabar Venta stopped on CInt("")).
+INSERT INTO mb_demo.persona_vendedor (idpersona, idvendedor) VALUES (774, 1) ON CONFLICT DO NOTHING;
 -- Each store has its place as the customers' screen (Clientes) stores it: district by ubigeo, zone and transport agency.
 INSERT INTO mb_demo.persona_local (idpersona, secuencia, agencia, direccion, codigo, idalmacen, departamento, provincia, distrito, zona, idagencia, idzona, ubigeo) VALUES
     (774, 1, 'TORTEVEX SAN ISIDRO', 'AV. JAVIER PRADO 2000, SAN ISIDRO', '001', 2, 'LIMA', 'LIMA', 'SAN ISIDRO', 'LIMA SUR', '1', '2', '150131'),

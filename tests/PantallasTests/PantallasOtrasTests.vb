@@ -265,13 +265,27 @@ Public Class PantallasOtrasTests
                 Assert.Equal("1", CStr(Ctl(pantalla, "busAlmacen").Codigo))
                 pantalla.Imprimir()
                 Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Text = "Documento de venta")
-                Assert.Contains("1000100001", vista.Controls.OfType(Of TextBox).Single().Text)
+                Assert.Contains("1000100001  JEAN CLASICO AZUL 30", vista.Controls.OfType(Of TextBox).Single().Text)   ' the line's description (issue 73)
                 vista.Close()
             End Using
         Finally
             Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @i", "@i", id)
             Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @i", "@i", id)
         End Try
+    End Sub
+
+    ''' <summary>The Ecuador sale takes each seeded customer's own seller (issue 73 item 5: TORTEVEX had none, and Grabar Venta
+    ''' stopped on CInt("") of the disabled seller box).</summary>
+    <Fact>
+    Public Sub VentaDeEcuadorTomaElVendedorDeCadaCliente()
+        Using pantalla As New Tran_Documento_Venta_Ecuador_Edit
+            pantalla.Id_Registro = 0
+            pantalla.Show()
+            For Each cliente In {"1", "15", "774"}
+                Ctl(pantalla, "busCliente").Codigo = cliente
+                Assert.True(CInt(Ctl(pantalla, "cboVendedor").Codigo) > 0, cliente)
+            Next
+        End Using
     End Sub
 
     ''' <summary>Plantillas (Man_Plantilla) -> Nuevo: the designer opens on the type's report and Grabar stores a new template
