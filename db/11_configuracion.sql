@@ -171,7 +171,8 @@ INSERT INTO mb_demo.documento_serie (codigo_documento, numero_serie, serie, idsu
     ('001', 1, 'F001', 1, 1, 0, 30, 'FAC', 'S', 'A4'), ('003', 1, 'B001', 1, 1, 0, 30, 'BOL', 'S', 'A4'),
     ('005', 1, 'T001', 1, 1, 120, 30, 'GR', 'S', 'A4'), ('007', 1, 'F001', 1, 1, 0, 30, 'NC', 'S', 'A4'),
     ('033', 1, '001', 1, 1, 0, 30, 'GI', 'S', 'A4'), ('040', 1, 'P001', 1, 1, 0, 30, 'PER', 'S', 'A4'),
-    ('067', 3, 'F003', 1, 1, 0, 30, 'FVE', 'S', 'TICKET'), ('068', 3, 'B003', 1, 1, 0, 30, 'BVE', 'S', 'TICKET'), ('069', 1, 'FC01', 1, 1, 0, 30, 'NCE', 'S', 'TICKET');
+    ('067', 3, 'F003', 1, 1, 0, 30, 'FVE', 'S', 'TICKET'), ('068', 3, 'B003', 1, 1, 0, 30, 'BVE', 'S', 'TICKET'), ('069', 1, 'FC01', 1, 1, 0, 30, 'NCE', 'S', 'TICKET'),
+    ('069', 2, 'BC02', 1, 1, 0, 30, 'NCE', 'N', 'TICKET');
 
 INSERT INTO mb_demo.moneda (codigo_moneda, moneda, abreviado, moneda_reporte) VALUES ('01', 'SOLES', 'S/', 'SOLES'), ('02', 'DOLARES AMERICANOS', 'US$', 'DOLARES');
 

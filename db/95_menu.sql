@@ -432,12 +432,12 @@ INSERT INTO mb_demo.Menu (IdMenu, Menu, IdPadre, Formulario, Orden, IdModulo) VA
 
 -- The lists from which the menu lets the user choose the record a screen works on (Principal.Elegir): kinds of
 -- search whose columns are named as the screen's properties they set. 9501: the physical counts (InventarioEdit),
--- 9502: the documents with a balance to collect (Tran_Cuentas_x_Cobrar_DetalleDoc), 9503: the sales a credit note
+-- 9502: the documents with a balance to collect (Tran_Cuentas_x_Cobrar_DetalleDoc), 9503: the point-of-sale sales a credit note
 -- is made for or that are edited (VentaRapidaNuevaNCLocal, VentaRapidaNuevaNCRemoto, VentaRapidaRetailEditLocal).
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
 (9501, 'id_registro', 'glosa', 'Tomas de Inventario', 'SELECT t.codigo_inventario AS id_registro, t.fecha, t.codigo_almacen, al.almacen, t.glosa FROM toma_inventario t LEFT JOIN almacen al ON CAST(al.idalmacen AS varchar(20)) = t.codigo_almacen WHERE t.codigo_estado <> ''05'''),
 (9502, 'codigo_movimiento_caja', 'documento', 'Documentos por cobrar', 'SELECT c.idtransaccion AS codigo_movimiento_caja, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.importe_total - c.importe_acuenta AS pendiente FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.importe_acuenta < c.importe_total AND c.codigo_documento NOT IN (''003'', ''069'')'),
-(9503, 'idtransaccion', 'documento', 'Ventas', 'SELECT c.idtransaccion, c.idtransaccion AS codigo_movimiento_caja, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.codigo_documento, c.numero_serie, c.numero_documento, c.flag_docmanual, c.tipo_cambio AS tipocambio, c.codigo_documento AS codigo_documento_ref, c.numero_documento AS documento_ref, c.numero_serie AS serie_ref, c.flag_docmanual AS flag_docmanual_ref FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.codigo_documento NOT IN (''003'', ''069'')')
+(9503, 'idtransaccion', 'documento', 'Ventas', 'SELECT c.idtransaccion, c.idtransaccion AS codigo_movimiento_caja, c.fecha_documento AS fecha, c.documento, c.nombre, c.importe_total AS total, c.codigo_documento, c.numero_serie, c.numero_documento, c.flag_docmanual, c.tipo_cambio AS tipocambio, c.codigo_documento AS codigo_documento_ref, c.numero_documento AS documento_ref, c.numero_serie AS serie_ref, c.flag_docmanual AS flag_docmanual_ref FROM cabecera_documento c WHERE c.codigo_estado <> ''05'' AND c.flag_pos = ''S'' AND c.codigo_documento NOT IN (''003'', ''069'')')
 ON CONFLICT (idbusqueda) DO NOTHING;
 -- 9504: the cost centres whose accounting destination is set (Man_Centro_Costo_Contable_Edit).
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES

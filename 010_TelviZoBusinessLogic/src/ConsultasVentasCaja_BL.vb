@@ -181,7 +181,7 @@ Public Class ConsultasVentasCaja_BL
 
     Private Shared Function Vendidos(Codigo_Marca As Object, HoraIni As Object, HoraFin As Object, Columnas As String, Agrupar As String) As String
         Return "SELECT " & Columnas & " FROM detalle_documento l INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion " &
-            "LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal WHERE" & Valido & " AND (@m = 0 OR p.codigo_marca = @m) " &
+            "LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal WHERE" & Valido & " AND l.codigo_producto <> '' AND (@m = 0 OR p.codigo_marca = @m) " &
             "AND CAST(c.fecha_creacion AS time) BETWEEN CAST(@hi AS time) AND CAST(@hf AS time)" & Agrupar
     End Function
 

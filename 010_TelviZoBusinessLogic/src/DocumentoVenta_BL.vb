@@ -339,9 +339,12 @@ Public Class DocumentoVenta_BL
             If String.IsNullOrEmpty(BE.Documento) Then BE.Documento = Format(BE.Numero_Serie, "000") & "-" & Format(BE.Numero_Documento, "00000000")
             Return True
         End If
+        ' a note takes a series of its document's letter (a boleta's note a B series, a factura's an F series), where the document has one
         Dim s = l.Tabla("SELECT numero_serie, serie FROM documento_serie WHERE codigo_documento = @doc AND codigo_estado = '01' AND (idsucursal IS NULL OR idsucursal = @suc) " &
-                        "ORDER BY CASE WHEN cuenta_banco = @cta THEN 0 ELSE 1 END, flag_predeterminado DESC, numero_serie",
-                        "@doc", BE.Codigo_Documento, "@suc", Datos.IdSucursal(), "@cta", If(BE.Cuenta_Banco, ""))
+                        "ORDER BY CASE WHEN serie LIKE (SELECT LEFT(r.documento, 1) FROM cabecera_documento r WHERE r.idtransaccion = @ref) || '%' THEN 0 ELSE 1 END, " &
+                        "CASE WHEN cuenta_banco = @cta THEN 0 ELSE 1 END, flag_predeterminado DESC, numero_serie",
+                        "@doc", BE.Codigo_Documento, "@suc", Datos.IdSucursal(), "@cta", If(BE.Cuenta_Banco, ""),
+                        "@ref", If(BE.Codigo_Movimiento_Caja_Ref > 0, BE.Codigo_Movimiento_Caja_Ref, BE.Idtransaccion_referencia))
         If s.Rows.Count = 0 Then Return False
         BE.Numero_Serie = CInt(s.Rows(0)("numero_serie"))
         BE.Numero_Documento = CInt(l.Escalar("UPDATE documento_serie SET numero_actual = COALESCE(numero_actual, 0) + 1 WHERE codigo_documento = @doc AND numero_serie = @s RETURNING numero_actual",

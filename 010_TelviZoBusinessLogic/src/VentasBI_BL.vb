@@ -1,4 +1,4 @@
-''' <summary>Sales analyses (pivot screens DM*): every line sold, with its product's brand (g), category (f), line (h), season (x) and
+''' <summary>Sales analyses (pivot screens DM*): every line sold of a product (a letter's lines hold none), with its product's brand (g), category (f), line (h), season (x) and
 ''' branch (d, j) at hand, so that the screens' given filter texts apply; credit notes count negative (factor -1 on their quantities and
 ''' cost; their amounts are stored negative).</summary>
 Public Class VentasBI_BL
@@ -14,7 +14,7 @@ Public Class VentasBI_BL
         "l.importe_impuesto, l.importe_total, " &
         "l.costo_unitario, l.cantidad * l.costo_unitario * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS costo_venta FROM detalle_documento l " &
         "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
-        "LEFT JOIN persona pe ON pe.idpersona = c.idpersona WHERE c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h) a " &
+        "LEFT JOIN persona pe ON pe.idpersona = c.idpersona WHERE c.codigo_estado <> '05' AND l.codigo_producto <> '' AND c.fecha_documento >= @d AND c.fecha_documento < @h) a " &
         "LEFT JOIN marca g ON g.codigo_marca = a.codigo_marca LEFT JOIN familia_categoria f ON f.idcategoria = a.idcategoria " &
         "LEFT JOIN familia_linea h ON h.idcategoria = a.idcategoria AND h.idlinea = a.idlinea LEFT JOIN (SELECT codigotemporada AS iditem, temporada AS item FROM temporada) x " &
         "ON x.iditem = a.codigotemporada LEFT JOIN m_sucursales d ON d.idsucursal = a.idsucursal LEFT JOIN m_sucursales j ON j.idsucursal = a.idsucursal " &

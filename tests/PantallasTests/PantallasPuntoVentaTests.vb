@@ -247,7 +247,7 @@ Public Class PantallasPuntoVentaTests
     End Sub
 
     ''' <summary>The credit note of a sale (VentaRapidaNuevaNCLocal opened with the sale): the customer's panel, its lines and the four kinds
-    ''' of note; a quantity refused, then a valid one; Imprimir records the note against the sale, and the goods come back into stock at the
+    ''' of note; a quantity refused, then a valid one; Imprimir records the store's kind of note against the sale, and the goods come back into stock at the
     ''' cost the sale's exit took them out at (the sale's line kept no cost, so the return came in at 0).</summary>
     <Fact>
     Public Sub Nota_de_credito_de_una_venta_muestra_sus_lineas_y_se_graba()
@@ -256,6 +256,8 @@ Public Class PantallasPuntoVentaTests
             .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Secuencia = 1, .Fecha = Today, .Codigo_Producto = Venta.Producto, .Cantidad = 1,
                 .Costo_Movimiento = 10, .Costo_MovimientoD = 2.5D, .flag_consignacion = ""}}}
         Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), salida, Nothing)
+        ' as the settings ship it, before any screen loads the store's electronic invoicing
+        ConfigurationManager.AppSettings.Set("IsFacElectronica", "0")
         Using mdi As New Form With {.IsMdiContainer = True}, pantalla As New VentaRapidaNuevaNCLocal With {.Idtransaccion = id}
             mdi.Show()
             pantalla.MdiParent = mdi
@@ -289,6 +291,9 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion_referencia = @id AND flag_notacredito = 'S'", "@id", id)))
         ' Its ticket carries the note's own number.
         Dim documento = CStr(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion_referencia = @id", "@id", id))
+        ' The demo store is electronic: the note is the electronic one (069), on a boleta's series.
+        Assert.Equal("069", Ejecutar("SELECT codigo_documento FROM cabecera_documento WHERE idtransaccion_referencia = @id", "@id", id))
+        Assert.StartsWith("B", documento)
         Dim ticket = New DirectoryInfo(ConfigurationManager.AppSettings("ruta_impresion_pos")).GetFiles("ticket_*.prn").OrderBy(Function(f) f.LastWriteTime).Last()
         Assert.Contains(documento, File.ReadAllText(ticket.FullName))
         ' The sale's line keeps what was returned, so it can't be returned twice.

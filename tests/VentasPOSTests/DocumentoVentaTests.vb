@@ -56,6 +56,29 @@ Public Class DocumentoVentaTests
         Assert.Equal(7.5D, CDec(linea("costo_movimientod")))
     End Sub
 
+    ''' <summary>An electronic credit note (069) takes a series of its document's letter: on a boleta a B series, on a factura an F one.</summary>
+    <Fact>
+    Public Sub Nota_electronica_toma_una_serie_de_la_letra_de_su_documento()
+        For Each doc In {"03", "01"}
+            Dim vendida = Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59))
+            vendida.Codigo_Documento = doc
+            Dim nota = Venta.Nueva(-59, Today, "0001")
+            nota.Codigo_Documento = "069" : nota.Flag_notacredito = "S" : nota.Idtransaccion_referencia = DocumentoVenta_BL.NuevoComercial(vendida, Nothing, Nothing)
+            Assert.StartsWith(If(doc = "03", "B", "F"), DocumentoVenta_BL.ObtenerCabecera(DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing), "").Documento)
+        Next
+    End Sub
+
+    ''' <summary>The sales list that 91 and 95 open from (kind 9503, as Principal.Elegir reads it) offers point-of-sale sales, not a wholesale invoice.</summary>
+    <Fact>
+    Public Sub Lista_de_ventas_del_punto_de_venta_no_ofrece_documentos_mayoristas()
+        Dim factura = Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 3,
+            .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 118})
+        Dim vendida = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
+        Dim lista = Busqueda_Nuevo_BL.Listar("", "", 9503, False, True)
+        Assert.Single(lista.Select("idtransaccion = " & vendida))
+        Assert.Empty(lista.Select("idtransaccion = " & factura))
+    End Sub
+
     <Fact>
     Public Sub Documento_sin_serie_no_se_graba()
         Dim BE = Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10))

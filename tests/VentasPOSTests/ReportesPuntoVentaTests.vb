@@ -29,6 +29,16 @@ Public Class ReportesPuntoVentaTests
         Assert.Equal(1, ConsultasVentasCaja_BL.ProductosVendidosResumen(0, Today, Today, "00", "23").Select("codigo_producto = '" & Venta.Producto & "' AND marca IS NOT NULL").Length)
     End Sub
 
+    ''' <summary>The letters of a letters credit (035), whose lines hold no product, are no products sold (79) nor sales analysed (7).</summary>
+    <Fact>
+    Public Sub Letras_no_cuentan_como_productos_vendidos()
+        Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "035", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 15,
+            .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 90, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE) From {
+            New Documento_Transaccion_BE.DetalleBE With {.Cantidad = 1, .Precio_Unitario = 90, .Importe_SubTotal = 90, .Importe_Total = 90}}})
+        Assert.Empty(ConsultasVentasCaja_BL.ProductosVendidosResumen(0, Today, Today, "00", "23").Select("codigo_producto IS NULL OR codigo_producto = ''"))
+        Assert.Empty(VentasBI_BL.AnalisisVentas(Today, Today, Nothing, 0).Select("codigo_producto IS NULL OR codigo_producto = ''"))
+    End Sub
+
     <Fact>
     Public Sub Comisiones_del_vendedor_cuentan_sus_ventas_al_contado()
         Dim antes = UnidadesContado()
