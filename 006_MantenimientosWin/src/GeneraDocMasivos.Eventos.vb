@@ -17,6 +17,13 @@ Partial Public Class GeneraDocMasivos
         actualizaLabels()
     End Sub
 
+    ''' <summary>True when an order's lines are shown; otherwise the user is told to choose one.</summary>
+    Private Function PedidoElegido() As Boolean
+        If TBDet.Rows.Count > 0 AndAlso TBDet.Columns.Contains("atender_ahora") Then Return True
+        AlertControl1.Show(Me, "Denegado", "Primero elija un Pedido.", "", My.Resources.problema)
+        Return False
+    End Function
+
     Private Sub cboEmpresas_EditValueChanged(sender As Object, e As EventArgs) Handles cboEmpresas.EditValueChanged
         If Not IsDBNull(cboEmpresas.GetColumnValue("flag_agente_percepcion")) Then
             flag_agente_percepcion = (cboEmpresas.GetColumnValue("flag_agente_percepcion") = "S")
@@ -54,10 +61,7 @@ Partial Public Class GeneraDocMasivos
     ''' the matching lines of the loaded order; codes that are not products or not in the order are reported.
     ''' </summary>
     Private Sub btnImportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportar.ItemClick
-        If TBDet.Rows.Count = 0 OrElse Not TBDet.Columns.Contains("atender_ahora") Then
-            AlertControl1.Show(Me, "Denegado", "Primero elija un Pedido.", "", My.Resources.problema)
-            Exit Sub
-        End If
+        If Not PedidoElegido() Then Exit Sub
         Dim f As New DetalleProductosImportar
         f.Entity = "Detalle Productos"
         f.ShowDialog()

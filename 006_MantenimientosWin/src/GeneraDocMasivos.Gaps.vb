@@ -20,7 +20,7 @@ Partial Public Class GeneraDocMasivos
     Public Sub Grabar_Venta()
         Try
 
-            If Not Validar_Cabecera() Then
+            If Not PedidoElegido() OrElse Not Validar_Cabecera() Then
                 Exit Sub
             End If
 
@@ -344,7 +344,12 @@ Partial Public Class GeneraDocMasivos
                 ' The next document takes the numbers after these: the invoice's next and the guide's series moved on.
                 txtNumero.EditValue = BE.Numero_Documento
                 buscaCorrelativo()
-                actualizar()
+                ' The list comes back and the lines shown are those of the order it focuses (none when it is empty), as a click on it shows them.
+                TBDet.Clear()
+                actualizaLabels()
+                actualizar_inicio()
+                actualizar_fin()
+                verDetalle()
 
             End If
 

@@ -191,25 +191,15 @@ Public Class PantallasOtrasTests
             .Detalles = New List(Of Pedidos_BE.DetalleBE)({
                 New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 10, .PRECIO_UNITARIO = 89.9D, .PRECIO_PUBLICO = 76.1864D, .PORCENTAJE_DESCUENTO = 5, .IMPORTE_TOTAL = 854.05D},
                 New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100002", .CANTIDAD = 5, .PRECIO_UNITARIO = 149D, .PRECIO_PUBLICO = 126.2712D, .IMPORTE_TOTAL = 745D}})}
-        Assert.True(BL.nuevo(ped))
-        BL.envioAprobacion(ped.IDPEDIDO, "VENTAS")
-        Assert.True(BL.aprobarPedido(ped.IDPEDIDO, BL.traerPedidoPorId(ped.IDPEDIDO).IDAUDITORIA))
+        Aprobado(ped)
         Using pantalla As New GeneraDocMasivos
             pantalla.Show()
             ' Three of the five at 149.00 with the ten first, the other two after.
             For Each parte In {3D, 2D}
-                Ctl(pantalla, "btnBuscar").PerformClick()
-                Terminado(Ctl(pantalla, "hiloDatos"))
-                Dim gv = Ctl(pantalla, "gvPrincipal")
-                gv.FocusedRowHandle = Enumerable.Range(0, gv.RowCount).First(Function(i) CInt(gv.GetRowCellValue(i, "idpedido")) = ped.IDPEDIDO)
-                pantalla.verDetalle()
-                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                Elegido(pantalla, ped)
                 Ctl(pantalla, "gvDetalle").FocusedRowHandle = 1
                 Ctl(pantalla, "gvDetalle").SetRowCellValue(1, "atender_ahora", parte)
-                Ctl(pantalla, "busDocumento").Codigo = "001"
-                Ctl(pantalla, "txtNumero").EditValue = CInt(Ejecutar("SELECT MAX(numero_actual) + 1 FROM documento_serie WHERE codigo_documento = '001' AND numero_serie = @s", "@s", CInt(Ctl(pantalla, "cbSerie").EditValue)))
-                Ctl(pantalla, "cboMotivo").EditValue = "01"   ' VENTA: the goods leave on a guide
-                pantalla.Grabar_Venta()
+                Facturado(pantalla)
             Next
             Terminado(Ctl(pantalla, "hiloDatos"))
             ' The next document is offered the invoice's and the guide's next numbers (it kept the invoice's used one and cleared the guide's).
@@ -222,6 +212,55 @@ Public Class PantallasOtrasTests
         Assert.Equal(0D, CDec(Ejecutar("SELECT SUM(ABS(importe_subtotal + importe_impuesto - importe_total)) FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
         Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM detalle_documento WHERE idpedido = @p AND precio_unitario NOT IN (89.90, 149.00)", "@p", ped.IDPEDIDO)))
         Assert.Equal("10", BL.traerPedidoPorId(ped.IDPEDIDO).CODIGO_ESTADO)
+    End Sub
+
+    ''' <summary>GeneraDocMasivos (66) after a save shows the lines of the order its list then focuses, and a second Nuevo invoices that order
+    ''' with its own lines, seller and discount (issue 73 item 1: the invoiced order's lines stayed on screen under the next order).</summary>
+    <Fact>
+    Public Sub GeneraDocMasivosTrasGrabarFacturaElPedidoEnfocadoConSusLineas()
+        Dim a As New Pedidos_BE With {.IDPERSONA = 3, .IDALMACEN = 1, .IDSUCURSAL = 1, .IDVENDEDOR = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .FLAG_PRECIO_IMPONIBLE = "N", .IMPORTE_TOTAL = 179.8D,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 89.9D, .PRECIO_PUBLICO = 76.1864D, .IMPORTE_TOTAL = 179.8D}})}
+        Dim b As New Pedidos_BE With {.IDPERSONA = 3, .IDALMACEN = 1, .IDSUCURSAL = 1, .IDVENDEDOR = 3, .PORC_DESCUENTO = 5, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .FLAG_PRECIO_IMPONIBLE = "N", .IMPORTE_TOTAL = 149D,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100002", .CANTIDAD = 1, .PRECIO_UNITARIO = 149D, .PRECIO_PUBLICO = 126.2712D, .IMPORTE_TOTAL = 149D}})}
+        Aprobado(a) : Aprobado(b)
+        Using pantalla As New GeneraDocMasivos
+            pantalla.Show()
+            Elegido(pantalla, a)
+            Facturado(pantalla)
+            ' The list now starts at b, the newest approved order, and its line is the one shown.
+            Assert.Equal(b.IDPEDIDO, CInt(Ctl(pantalla, "gvPrincipal").GetFocusedRowCellValue("idpedido")))
+            Assert.Equal({"1000100002"}, CType(Ctl(pantalla, "gcDetalle").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codigo_producto"))))
+            Facturado(pantalla)
+        End Using
+        Assert.Equal("3 5.00 1000100002 1", CStr(Ejecutar("SELECT c.idvendedor || ' ' || c.porcentaje_descuento || ' ' || STRING_AGG(d.codigo_producto || ' ' || CAST(d.cantidad AS int), ',') FROM cabecera_documento c " &
+                                                   "JOIN detalle_documento d ON d.idtransaccion = c.idtransaccion WHERE d.idpedido = @p GROUP BY c.idvendedor, c.porcentaje_descuento", "@p", b.IDPEDIDO)))
+    End Sub
+
+    Private Shared Sub Aprobado(ped As Pedidos_BE)
+        Dim BL As New TelviZo.BusinessLogic.Pedidos_BL
+        Assert.True(BL.nuevo(ped))
+        BL.envioAprobacion(ped.IDPEDIDO, "VENTAS")
+        Assert.True(BL.aprobarPedido(ped.IDPEDIDO, BL.traerPedidoPorId(ped.IDPEDIDO).IDAUDITORIA))
+    End Sub
+
+    ''' <summary>Lists the approved orders and shows the order's lines, as a click on it does.</summary>
+    Private Shared Sub Elegido(pantalla As GeneraDocMasivos, ped As Pedidos_BE)
+        Ctl(pantalla, "btnBuscar").PerformClick()
+        Terminado(Ctl(pantalla, "hiloDatos"))
+        Dim gv = Ctl(pantalla, "gvPrincipal")
+        gv.FocusedRowHandle = Enumerable.Range(0, gv.RowCount).First(Function(i) CInt(gv.GetRowCellValue(i, "idpedido")) = ped.IDPEDIDO)
+        pantalla.verDetalle()
+        Terminado(Ctl(pantalla, "BackgroundWorker1"))
+    End Sub
+
+    ''' <summary>Invoices what the screen shows as a FACTURA for VENTA (the goods leave on a guide) at the series' next number; the lines shown
+    ''' next are loaded.</summary>
+    Private Shared Sub Facturado(pantalla As GeneraDocMasivos)
+        Ctl(pantalla, "busDocumento").Codigo = "001"
+        Ctl(pantalla, "txtNumero").EditValue = CInt(Ejecutar("SELECT MAX(numero_actual) + 1 FROM documento_serie WHERE codigo_documento = '001' AND numero_serie = @s", "@s", CInt(Ctl(pantalla, "cbSerie").EditValue)))
+        Ctl(pantalla, "cboMotivo").EditValue = "01"
+        pantalla.Grabar_Venta()
+        Terminado(Ctl(pantalla, "BackgroundWorker1"))
     End Sub
 
     ''' <summary>Ecuador's Reg. Doc. Ventas (Tran_Documento_Venta_Ecuador_Edit, credential mantenimientos_Ecuador): a sale saved on
