@@ -16,7 +16,8 @@ Public Class Asiento_BL
                 ' The letter's amount is the one its screen shows (importe); a reopened credit's letters also carry the total they were saved with.
                 Dim d = Linea(Vou, moneda, CDec(Valor(r, "importe", Valor(r, "importe_total", 0))), "D", tc)
                 d.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica(If(moneda = "01", "LETRAS POR COBRAR MN", "LETRAS POR COBRAR ME"), BE.Fecha.Year)
-                d.Codigo_Documento = CStr(Valor(r, "codigo_documento", "")) : d.Documento = CStr(Valor(r, "documento", ""))
+                ' The letter's document is the one it is issued as: its series (1, as the credit issues it) and number (001-1), not the bare number.
+                d.Codigo_Documento = CStr(Valor(r, "codigo_documento", "")) : d.Documento = Format(CInt(Valor(r, "numero_serie", 1)), "000") & "-" & CStr(Valor(r, "documento", ""))
                 ' A letter not issued yet (first save) is of the letters' document type, as the credit issues it.
                 If d.Codigo_Documento = "" Then d.Codigo_Documento = Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar")
                 d.Fecha_Vencimiento = CDate(Valor(r, "fecha_vencimiento", BE.Fecha))

@@ -2,9 +2,13 @@
 ''' with the services of purchase orders charged to them (flag_servicio). The exit and entry documents are kardex documents linked by confirmaMovimiento.</summary>
 Public Class Transformaciones_BL
 
-    ''' <summary>The lines of the transformation (none for 0); a service line's costo_unitario is its total, as the screen saves it.</summary>
+    ''' <summary>The lines of the transformation (none for 0); a service line's costo_unitario is its total, as the screen saves it. A produced
+    ''' line's costo is its share by quantity of the consumed lines' total (the screen saves none for it): generaParte values the entry with it.</summary>
     Private Shared Function Lineas(Id As Object, EntradaSalida As String, Servicio As String) As DataTable
-        Return Datos.Tabla("SELECT d.secuencia, d.codigo_producto, p.producto, p.codigo_unimed, d.cantidad, d.costo_unitario AS costo, " &
+        Return Datos.Tabla("SELECT d.secuencia, d.codigo_producto, p.producto, p.codigo_unimed, d.cantidad, CASE WHEN d.entrada_salida = 'E' AND d.flag_servicio = 'N' THEN " &
+            "d.cantidad * (SELECT SUM(s.cantidad * s.costo_unitario) FROM transformacion_detalle s WHERE s.idtransformacion = d.idtransformacion AND s.entrada_salida = 'S') / " &
+            "NULLIF((SELECT SUM(e.cantidad) FROM transformacion_detalle e WHERE e.idtransformacion = d.idtransformacion AND e.entrada_salida = 'E' AND e.flag_servicio = 'N'), 0) " &
+            "ELSE d.costo_unitario END AS costo, " &
             "CASE WHEN d.flag_servicio = 'S' THEN d.costo_unitario ELSE d.cantidad * d.costo_unitario END AS importe_total, d.precio_unitario, d.idorden, o.numero_orden, " &
             "o.fecha_emision, o.codigo_moneda AS simbolo_moneda FROM transformacion_detalle d LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
             "LEFT JOIN compras_orden_cabecera o ON o.idorden = d.idorden WHERE d.idtransformacion = @id AND d.entrada_salida = @es AND d.flag_servicio = @s ORDER BY d.secuencia",

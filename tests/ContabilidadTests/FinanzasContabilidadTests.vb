@@ -94,6 +94,16 @@ Public Class FinanzasContabilidadTests
         Assert.Equal("1213", Vou.Detalles.Single().Cuenta)
     End Sub
 
+    ''' <summary>The letters voucher's line of a letter carries the letter as the credit issues it (series 001 and its number), not the instalment's number.</summary>
+    <Fact>
+    Public Sub Asiento_de_letras_lleva_el_numero_de_la_letra()
+        Dim TB_Cuota = Credito_BL.Listar_Todos_Cuotas(0)
+        TB_Cuota.Rows.Add(TB_Cuota.NewRow)
+        TB_Cuota.Rows(0)("cuota") = 1 : TB_Cuota.Rows(0)("documento") = "1" : TB_Cuota.Rows(0)("importe") = 40D : TB_Cuota.Rows(0)("fecha_vence") = New Date(2026, 10, 1)
+        Dim Vou = Asiento_BL.Asiento_Documento_Letra_x_Cobrar(New Credito_BE With {.Fecha = New Date(2026, 9, 1), .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Glosa = "LETRAS"}, Nothing, TB_Cuota)
+        Assert.Equal("001-1", Vou.Detalles.Single().Documento)
+    End Sub
+
     <Fact>
     Public Sub Lineas_contables_se_listan_una_vez_cada_una()
         Dim lineas = New LineaContable_BL().traerLineasContables(Nothing, Nothing)

@@ -94,17 +94,8 @@ Public Class PantallasInventarioReposicionTests
         Try
             Dim p = Producto(), nuevo = Producto()
             Dim glosa = "TRANSFORMACION " & Now.Ticks
-            Dim responder As EventHandler = Sub(s, e)
-                                                For Each f In Application.OpenForms.OfType(Of CabeceraGuias).ToList()
-                                                    Ctl(f, "txtSerie").EditValue = 1
-                                                    Ctl(f, "txtNumero").EditValue = 900001
-                                                    Ctl(f, "cboMovimiento").EditValue = 10
-                                                    Ctl(f, "cboPersona").EditValue = 2
-                                                    f.Aceptar()
-                                                Next
-                                            End Sub
             Using t As New Timer With {.Interval = 200}
-                AddHandler t.Tick, responder
+                AddHandler t.Tick, AddressOf Cabecera
                 Confirmando(Sub()
                                 t.Start()
                                 Using pantalla As New TransformacionesEdit With {.Idtransformacion = 0, .Padre = New Transformaciones}
@@ -131,6 +122,40 @@ Public Class PantallasInventarioReposicionTests
             Ejecutar("DELETE FROM compras_orden_detalle WHERE idorden = @o", "@o", orden)
             Ejecutar("DELETE FROM compras_orden_cabecera WHERE idorden = @o", "@o", orden)
         End Try
+    End Sub
+
+    ''' <summary>The header dialog of the transformation's warehouse document (CabeceraGuias), answered with series 1, number 900001.</summary>
+    Private Shared Sub Cabecera(s As Object, e As EventArgs)
+        For Each f In Application.OpenForms.OfType(Of CabeceraGuias).ToList()
+            Ctl(f, "txtSerie").EditValue = 1
+            Ctl(f, "txtNumero").EditValue = 900001
+            Ctl(f, "cboMovimiento").EditValue = 10
+            Ctl(f, "cboPersona").EditValue = 2
+            f.Aceptar()
+        Next
+    End Sub
+
+    ''' <summary>Aprobar of a saved transformation (consumed 2 and 3 at 10.00, produced 5): its entry comes in at the consumed cost shared over the
+    ''' produced quantity, 50.00 at 10.00 (it came in at 0).</summary>
+    <Fact>
+    Public Sub TransformacionAprobadaEntraAlCostoConsumido()
+        Dim nuevo = Producto()
+        Dim id = New Transformaciones_BL().nuevo(New TransformacionesBE With {.Idalmacen = 1, .Fecha_emision = Now, .Tipo_cambio = 3.75D, .Detalles = {
+            New TransformacionesBE.DetalleBE With {.Secuencia = 1, .Codigo_producto = nuevo, .Entrada_salida = "E", .Cantidad = 5},
+            New TransformacionesBE.DetalleBE With {.Secuencia = 2, .Codigo_producto = Producto(), .Entrada_salida = "S", .Cantidad = 2, .Costo_unitario = 10},
+            New TransformacionesBE.DetalleBE With {.Secuencia = 3, .Codigo_producto = Producto(), .Entrada_salida = "S", .Cantidad = 3, .Costo_unitario = 10}}.ToList()})
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, AddressOf Cabecera
+            Confirmando(Sub()
+                            t.Start()
+                            Using pantalla As New TransformacionesEdit With {.Idtransformacion = id, .Padre = New Transformaciones}
+                                pantalla.Show()
+                                pantalla.aprobar()
+                            End Using
+                        End Sub)
+        End Using
+        Assert.Equal({50D, 10D}, {"costo_movimiento", "precio_unitario"}.Select(Function(c) CDec(Ejecutar("SELECT d." & c & " FROM detalle_kardex d " &
+            "JOIN transformacion t ON t.idkardex_entrada = d.idkardex WHERE t.idtransformacion = @t", "@t", id))))
     End Sub
 
     ''' <summary>Nuevo Salida on a type 1 transfer (Transferencias, TransferenciasTiendas) and on a type 2 one (DevolucionCD) writes its exit with the
