@@ -167,8 +167,8 @@ Partial Public Class Producto_PT_Edit_fenmedex
 
     Public Sub generaHijos()
         TBCodigos.Clear()
-        ' TBCodigos is cleared first, so no colours means an empty child list.
-        If TBColores.Rows.Count = 0 Then
+        ' TBCodigos is cleared first, so no colours (or no sizes yet: a colour ticked first) means an empty child list.
+        If TBColores.Rows.Count = 0 OrElse TBTallas.Rows.Count = 0 Then
             Exit Sub
         End If
         Dim dr As DataRow
@@ -209,6 +209,34 @@ Partial Public Class Producto_PT_Edit_fenmedex
         gvHijos.BestFitColumns()
 
 
+    End Sub
+
+    ' The colours and sizes of the characteristic picked, unticked, in their grids as the twin fills its own; the children follow their ticks.
+    Private Sub cboColores_Actualizado(ByVal Valor As String) Handles cboColores.Actualizado
+        TBColores = Items(cboColores, TBColores, gvColores)
+    End Sub
+
+    Private Sub cboTallas_Actualizado(ByVal Valor As String) Handles cboTallas.Actualizado
+        TBTallas = Items(cboTallas, TBTallas, gvTallas)
+    End Sub
+
+    ''' <summary>The items of the finder's characteristic, shown in the view; the table as it was when the finder holds none.</summary>
+    Private Function Items(ByVal Buscador As UC_Buscador_Nuevo, ByVal Tabla As DataTable, ByVal Vista As GridView) As DataTable
+        If Val(Buscador.Codigo) <= 0 Then Return Tabla
+        Tabla = BLCaracteristicas.traerItemsPorCaracteristica(CInt(Buscador.Codigo))
+        Vista.GridControl.DataSource = Tabla
+        Vista.BestFitColumns()
+        Return Tabla
+    End Function
+
+    ' A tick is posted to its row at once, so that generaHijos' Select sees it.
+    Private Sub Tick_Cambia(ByVal sender As Object, ByVal e As CellValueChangedEventArgs) Handles gvColores.CellValueChanged, gvTallas.CellValueChanged
+        CType(sender, GridView).GetDataRow(e.RowHandle)?.EndEdit()
+        generaHijos()
+    End Sub
+
+    Private Sub Hijos_Cambian(ByVal sender As Object, ByVal e As EventArgs) Handles txtPadre.EditValueChanged, txtProducto.EditValueChanged
+        generaHijos()
     End Sub
 
 End Class

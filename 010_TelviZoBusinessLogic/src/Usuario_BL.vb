@@ -5,9 +5,10 @@ Public Class Usuario_BL
         Return Datos.Obtener(Of Usuario_BE)("SELECT codigo_usuario, clave, nombre, cargo, codigo_estado, email, telefonos, idauditoria FROM usuario WHERE codigo_usuario = @u", "@u", Codigo_Usuario)
     End Function
 
-    ''' <summary>Active users (codigo_usuario, nombre, cargo, email); Filtro is given SQL over alias a.</summary>
+    ''' <summary>Active users (codigo_usuario, nombre, cargo, email, and codigo_estado as the number 1 that Usuarios' Activo check takes for ticked);
+    ''' Filtro is given SQL over alias a.</summary>
     Public Shared Function Lista_CB(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.codigo_usuario, a.nombre, a.cargo, a.email FROM usuario a WHERE a.codigo_estado = '01'" & Datos.Filtro(Filtro) & " ORDER BY a.nombre")
+        Return Datos.Tabla("SELECT a.codigo_usuario, a.nombre, a.cargo, a.email, CAST(a.codigo_estado AS int) AS codigo_estado FROM usuario a WHERE a.codigo_estado = '01'" & Datos.Filtro(Filtro) & " ORDER BY a.nombre")
     End Function
 
     Public Shared Function Nuevo(ByVal BE As Usuario_BE, ByVal Grupos As List(Of Erp_Grupo_BE)) As Boolean

@@ -320,6 +320,18 @@ Public Class ComercialTests
         End Using
     End Sub
 
+    ''' <summary>Usuarios' Activo check (ValueChecked 1) is ticked for an active user: the list gave no codigo_estado (issue 73 item 6).</summary>
+    <Fact>
+    Public Sub UsuariosMarcaActivoAlUsuarioActivo()
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Using pantalla As New Man_Usuario
+            pantalla.Show()
+            Dim vista = Ctl(pantalla, "GridView2")
+            Dim admin = Enumerable.Range(0, vista.RowCount).First(Function(i) CStr(vista.GetRowCellValue(i, "codigo_usuario")) = "ADMIN")
+            Assert.Equal("True", vista.GetRowCellDisplayText(admin, "codigo_estado"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub DocumentoDeVentaNuevoSinDocumentoMarcaYDesmarcaConsignacionYMuestraSusLineas()
         Using pantalla As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "", .Flag_consignacion = "N"}

@@ -139,6 +139,35 @@ Public Class PantallasOtrasTests
         End Try
     End Sub
 
+    ''' <summary>A Fenmedex product saved with two colours and two sizes ticked has its four children: the Colores and Tallas finders
+    ''' filled no grid, so no child was made (issue 73 item 4).</summary>
+    <Fact>
+    Public Sub ProductoFenmedexGrabaUnHijoPorColorYTalla()
+        Dim cod = "FH" & (DateTime.Now.Ticks Mod 100000).ToString()
+        Try
+            Using pantalla As New Producto_PT_Edit_fenmedex
+                pantalla.Id_Registro = ""
+                pantalla.Show()
+                DatosDeTela(pantalla)
+                Ctl(pantalla, "cboCoordinado").Codigo = "280802"
+                Ctl(pantalla, "txtPadre").EditValue = cod
+                Ctl(pantalla, "txtProducto").EditValue = "POLO"
+                For Each g In {("cboColores", "gvColores", "2806", "BLANCO", "ROJO"), ("cboTallas", "gvTallas", "2809", "L", "M")}
+                    Ctl(pantalla, g.Item1).Codigo = g.Item3
+                    Dim vista = Ctl(pantalla, g.Item2)
+                    For i = 0 To vista.RowCount - 1
+                        If {g.Item4, g.Item5}.Contains(CStr(vista.GetRowCellValue(i, "item"))) Then vista.SetRowCellValue(i, "ok", True)
+                    Next
+                Next
+                pantalla.Grabar()
+            End Using
+            Assert.Equal("POLO BLANCO L,POLO BLANCO M,POLO ROJO L,POLO ROJO M",
+                         Ejecutar("SELECT string_agg(producto, ',' ORDER BY producto) FROM producto WHERE codigo_padre = @c AND codigo_producto <> @c", "@c", cod))
+        Finally
+            BorrarTela(cod)
+        End Try
+    End Sub
+
     ''' <summary>A fabric's data in a fabric editor: TELAS, TEJIDO PLANO, JERSEY, unit 01, brand 1, season VERANO.</summary>
     Private Shared Sub DatosDeTela(pantalla As Form)
         For Each d In {("cbCategoria", CObj(3)), ("cbLinea", 1), ("cbSubLinea", 1), ("cbUnidadMedida", "01"), ("cbMarca", 1)}
