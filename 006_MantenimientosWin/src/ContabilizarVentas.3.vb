@@ -91,7 +91,7 @@ Partial Public Class ContabilizarVentas
                 filtro += " and isnull(a.idvoucher,0)=0"
             End If
 
-            TB = Documento_Transaccion_BL.Listar_Todos_Cabecera(deFechaInicio.EditValue, deFechaFin.EditValue, filtro)
+            TB = Documento_Transaccion_BL.Listar_Todos_Cabecera(deFechaInicio.EditValue, deFechaFin.EditValue, filtro, Pos:=True)
 
             For Each r As DataRow In TB.Rows
                 ' Every loaded row starts with "ok" unchecked; the result must have an "ok"

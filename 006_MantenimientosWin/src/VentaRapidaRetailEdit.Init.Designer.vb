@@ -112,43 +112,48 @@ Partial Class VentaRapidaRetailEdit
         Me.GridView2.GridControl = Me.GridControl1
         Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.cbTipoDoc, Me.RepositoryItemRichTextEdit1, Me.RepositoryItemMarqueeProgressBar1, Me.txtNumero, Me.txtDecimal, Me.txtDecimal4})
         Me.GridView2.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn2, Me.colCodigo, Me.colNombre, Me.colCantidad, Me.colCantidadRegalo, Me.colPrecioUnitario, Me.colPorcentajeDescuento, Me.GridColumn13, Me.GridColumn8, Me.GridColumn9, Me.GridColumn1})
-        Me.GridColumn2.Caption = "Grid Column2"
+        Me.GridColumn2.Caption = "Item"
+        Me.GridColumn2.FieldName = "secuencia"
         Me.GridColumn2.Visible = True
         Me.GridColumn2.VisibleIndex = 0
-        Me.colCodigo.Caption = "Codigo"
-        Me.colCodigo.FieldName = "Codigo"
+        Me.colCodigo.Caption = "Código"
+        Me.colCodigo.FieldName = "codigo_producto"
         Me.colCodigo.Visible = True
         Me.colCodigo.VisibleIndex = 1
-        Me.colNombre.Caption = "Nombre"
-        Me.colNombre.FieldName = "Nombre"
+        Me.colNombre.Caption = "Descripción"
+        Me.colNombre.FieldName = "producto"
         Me.colNombre.Visible = True
         Me.colNombre.VisibleIndex = 2
-        Me.colCantidad.Caption = "Cantidad"
-        Me.colCantidad.FieldName = "Cantidad"
+        Me.colCantidad.Caption = "Cant."
+        Me.colCantidad.FieldName = "cantidad"
         Me.colCantidad.Visible = True
         Me.colCantidad.VisibleIndex = 3
-        Me.colCantidadRegalo.Caption = "Cantidad Regalo"
-        Me.colCantidadRegalo.FieldName = "CantidadRegalo"
+        Me.colCantidadRegalo.Caption = "Regalo"
+        Me.colCantidadRegalo.FieldName = "cantidad_regalo"
         Me.colCantidadRegalo.Visible = True
         Me.colCantidadRegalo.VisibleIndex = 4
-        Me.colPrecioUnitario.Caption = "Precio Unitario"
-        Me.colPrecioUnitario.FieldName = "PrecioUnitario"
+        Me.colPrecioUnitario.Caption = "P.Unit."
+        Me.colPrecioUnitario.FieldName = "precio_unitario"
         Me.colPrecioUnitario.Visible = True
         Me.colPrecioUnitario.VisibleIndex = 5
-        Me.colPorcentajeDescuento.Caption = "Porcentaje Descuento"
-        Me.colPorcentajeDescuento.FieldName = "PorcentajeDescuento"
+        Me.colPorcentajeDescuento.Caption = "% Dscto."
+        Me.colPorcentajeDescuento.FieldName = "porc_descuento"
         Me.colPorcentajeDescuento.Visible = True
         Me.colPorcentajeDescuento.VisibleIndex = 6
-        Me.GridColumn13.Caption = "Grid Column13"
+        Me.GridColumn13.Caption = "Dscto."
+        Me.GridColumn13.FieldName = "importe_descuento"
         Me.GridColumn13.Visible = True
         Me.GridColumn13.VisibleIndex = 7
-        Me.GridColumn8.Caption = "Grid Column8"
+        Me.GridColumn8.Caption = "Impuesto"
+        Me.GridColumn8.FieldName = "importe_impuesto"
         Me.GridColumn8.Visible = True
         Me.GridColumn8.VisibleIndex = 8
-        Me.GridColumn9.Caption = "Grid Column9"
+        Me.GridColumn9.Caption = "Total"
+        Me.GridColumn9.FieldName = "importe_total"
         Me.GridColumn9.Visible = True
         Me.GridColumn9.VisibleIndex = 9
-        Me.GridColumn1.Caption = "Grid Column1"
+        Me.GridColumn1.Caption = "Stock"
+        Me.GridColumn1.FieldName = "stock"
         Me.GridColumn1.Visible = True
         Me.GridColumn1.VisibleIndex = 10
         Me.lbGeneral.Location = New System.Drawing.Point(12, 40)
@@ -188,7 +193,7 @@ Partial Class VentaRapidaRetailEdit
         Me.LabelControl13.Location = New System.Drawing.Point(272, 130)
         Me.LabelControl13.Name = "LabelControl13"
         Me.LabelControl13.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl13.Text = "Label Control13"
+        Me.LabelControl13.Text = "Dscto. % :"
         Me.txtDscto.Location = New System.Drawing.Point(532, 130)
         Me.txtDscto.Name = "txtDscto"
         Me.txtDscto.Size = New System.Drawing.Size(240, 22)
@@ -223,11 +228,11 @@ Partial Class VentaRapidaRetailEdit
         Me.LabelControl12.Location = New System.Drawing.Point(532, 220)
         Me.LabelControl12.Name = "LabelControl12"
         Me.LabelControl12.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl12.Text = "Label Control12"
+        Me.LabelControl12.Text = "Doc. :"
         Me.LabelControl17.Location = New System.Drawing.Point(12, 250)
         Me.LabelControl17.Name = "LabelControl17"
         Me.LabelControl17.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl17.Text = "Label Control17"
+        Me.LabelControl17.Text = "Total :"
         Me.VGridControl1.Location = New System.Drawing.Point(272, 250)
         Me.VGridControl1.Name = "VGridControl1"
         Me.VGridControl1.Size = New System.Drawing.Size(240, 22)
@@ -237,10 +242,10 @@ Partial Class VentaRapidaRetailEdit
         Me.busGeneral.Location = New System.Drawing.Point(12, 280)
         Me.busGeneral.Name = "busGeneral"
         Me.busGeneral.Size = New System.Drawing.Size(240, 22)
-        Me.PanelControl2.Location = New System.Drawing.Point(12, 310)
+        Me.PanelControl2.Location = New System.Drawing.Point(12, 620)
         Me.PanelControl2.Name = "PanelControl2"
         Me.PanelControl2.Size = New System.Drawing.Size(760, 300)
-        Me.GridControl1.Location = New System.Drawing.Point(12, 620)
+        Me.GridControl1.Location = New System.Drawing.Point(12, 310)
         Me.GridControl1.Name = "GridControl1"
         Me.GridControl1.Size = New System.Drawing.Size(760, 300)
         Me.SplitContainerControl1.Location = New System.Drawing.Point(12, 930)
@@ -248,9 +253,9 @@ Partial Class VentaRapidaRetailEdit
         Me.SplitContainerControl1.Size = New System.Drawing.Size(760, 300)
         Me.Controls.Add(Me.lbGeneral)
         Me.Controls.Add(Me.DockPanel1)
-        Me.Controls.Add(Me.DockPanel1_Container)
+        Me.DockPanel1.Controls.Add(Me.DockPanel1_Container)
         Me.Controls.Add(Me.DockPanel2)
-        Me.Controls.Add(Me.DockPanel2_Container)
+        Me.DockPanel2.Controls.Add(Me.DockPanel2_Container)
         Me.Controls.Add(Me.cmdSalir)
         Me.Controls.Add(Me.lbSoles)
         Me.Controls.Add(Me.lbDolares)

@@ -40,6 +40,10 @@ Public Class Documento_Transaccion_BL
         "JOIN cabecera_documento c2 ON c2.idtransaccion = y.idtransaccion WHERE y.codigo_estado <> '05' GROUP BY y.idtransaccion) m ON m.idtransaccion = a.idtransaccion " &
         "WHERE a.flag_pos = 'N'"
 
+    ''' <summary>Cartera with the POS documents (flag_pos 'S') too, paid as their importe_acuenta says (their payments at the register).</summary>
+    Private Shared ReadOnly CarteraConPos As String = Cartera.Replace("WHERE a.flag_pos = 'N'", "WHERE 1 = 1").Replace("COALESCE(m.cobrado, 0)",
+        "CASE WHEN a.flag_pos = 'S' THEN a.importe_acuenta ELSE COALESCE(m.cobrado, 0) END")
+
     Private Const Movimientos As String = "SELECT a.idtransaccion, a.movimiento, a.fecha, a.fecha_cobranza, a.codigo_forma_pagoventa, f.forma_pagoventa AS forma_pago, a.codigo_moneda, " &
         "a.importe, a.importe_mn, a.importe_me, a.importe_mn AS importe_soles, a.importe_me AS importe_dolares, a.tipo_cambio, a.importe_retenido, a.codigo_banco, a.cuenta_banco, " &
         "a.numero_cheque, a.banco_cheque, a.flag_cheque, a.glosa, a.documento_referencia, a.documento_referencia AS recibo_cobranza, a.iddistribucion, a.idpedido, a.idliquidacion, " &
@@ -51,16 +55,17 @@ Public Class Documento_Transaccion_BL
     ''' b (persona), c (documento), f (forma_pago), j (orden_distribucion). The flags of the longer form keep only the documents
     ''' with a balance (Con_Saldo), without one (Cancelados) or all. With what posting the sales reads: flag_pos, flag_notacredito,
     ''' porc_impuesto, the branch's centro_costo, idvoucher_cobranza, flag_periodo_cerrado (the sales book's period of the document is
-    ''' closed; no points are paid on these documents); ok is the unticked Boolean mark of the lists that pick documents.</summary>
+    ''' closed; no points are paid on these documents); ok is the unticked Boolean mark of the lists that pick documents. Pos lists the
+    ''' POS sales too, as Reg. Doc. Ventas and Contabilizar Ventas do (they open and post them); the receivables leave it unset.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String, Optional ByVal FechaCorte As Object = Nothing,
                                                  Optional ByVal Cancelados As Boolean = False, Optional ByVal Con_Saldo As Boolean = False, Optional ByVal Todos As Boolean = False,
-                                                 Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False) As DataTable
+                                                 Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False, Optional ByVal Pos As Boolean = False) As DataTable
         Dim saldo = If(Con_Saldo, " WHERE a.saldo <> 0", If(Cancelados, " WHERE a.saldo = 0", ""))
         Return Datos.Booleano(Datos.Tabla("SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, x.flag_percepcion, x.importe_percepcion, s.centro_costo, 0 AS puntos_aplicados, " &
                            "COALESCE((SELECT MAX(y.idvoucher_cobranza) FROM movimiento_documento y WHERE y.idtransaccion = a.idtransaccion AND y.codigo_estado <> '05'), 0) AS idvoucher_cobranza, " &
                            "COALESCE((SELECT k.flag_cerrado FROM libro_contable_cierre k JOIN libro_contable_detalle l ON l.codigo_libro = k.codigo_libro " &
                            "AND l.concepto = 'REGISTRO DE VENTAS' WHERE k.anio = EXTRACT(YEAR FROM a.fecha_documento) AND k.mes = EXTRACT(MONTH FROM a.fecha_documento) LIMIT 1), 'N') AS flag_periodo_cerrado FROM (" &
-                           Cartera & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & ") a " &
+                           If(Pos, CarteraConPos, Cartera) & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & ") a " &
                            "JOIN cabecera_documento x ON x.idtransaccion = a.idtransaccion LEFT JOIN m_sucursales s ON s.idsucursal = x.idsucursal ORDER BY a.fecha_documento DESC, a.idtransaccion DESC",
                            "@ini", FechaIni, "@fin", FechaFin), "ok")
     End Function
@@ -409,7 +414,7 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>The credit notes of the period, the POS ones (flag_pos 'S', noted in the sale's flag_notacredito) with the others.</summary>
     Public Shared Function traerTiposNC(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(Cartera.Replace("WHERE a.flag_pos = 'N'", "WHERE 1 = 1") & " AND (c.flag_notacredito = 'S' OR a.flag_notacredito = 'S')" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento",
+        Return Datos.Tabla(CarteraConPos & " AND (c.flag_notacredito = 'S' OR a.flag_notacredito = 'S')" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento",
                            "@ini", FechaIni, "@fin", FechaFin)
     End Function
 

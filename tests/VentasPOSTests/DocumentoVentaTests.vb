@@ -34,6 +34,17 @@ Public Class DocumentoVentaTests
         Assert.Equal(1, Documento_Transaccion_BL.traerTiposNC(Today, Today, "1=1").Select("idtransaccion=" & id).Length)
     End Sub
 
+    ''' <summary>Contabilizar Ventas (and Reg. Doc. Ventas) list a quick sale, paid at the register, to open and post it; the receivables' call (no Pos) leaves it out.</summary>
+    <Fact>
+    Public Sub Venta_rapida_se_lista_para_contabilizar_y_no_en_la_cartera()
+        Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
+        Dim filtro = "c.flag_venta='S' and isnull(a.idvoucher,0)=0 AND a.idtransaccion=" & id
+        Dim fila = Documento_Transaccion_BL.Listar_Todos_Cabecera(Today, Today, filtro, Pos:=True).Rows(0)
+        Assert.Equal("S", CStr(fila("flag_pos")))
+        Assert.Equal(0D, CDec(fila("saldo")))
+        Assert.Equal(0, Documento_Transaccion_BL.Listar_Todos_Cabecera(Today, Today, filtro).Rows.Count)
+    End Sub
+
     ''' <summary>The sales data mart (DMVentas) gives a line's net cost as "Costo Venta Neta" (costo_venta2_q).</summary>
     <Fact>
     Public Sub Venta_da_su_costo_neto_al_analisis_de_ventas()
