@@ -25,6 +25,7 @@ Public Class DocumentoVenta_BL
         "d.porcentaje_descuento AS porc_descuento, d.porc_descuento_real, d.porcentaje_descuento1 AS porc_descuento1, d.porcentaje_descuento2 AS porc_descuento2, " &
         "d.importe_descuento1 AS descuento1, d.importe_descuento2 AS descuento2, d.importe_descuento, d.idmotor, d.idmotor2, d.importe_subtotal, d.importe_impuesto, " &
         "d.importe_total, COALESCE(d.importe_icbper, 0) AS importe_icbper, d.precio_unitario AS importe_unitario, 0 AS flag_solo_igv, CAST('' AS varchar(4)) AS codigo_impuesto, CAST('' AS varchar(4)) AS codigo_tipo_impuesto, CAST(0 AS numeric(18,2)) AS base_imponible_total, d.costo_unitario, d.costo_unitario AS costo_movimiento, d.codigo_vendedor, d.glosa_descuento, COALESCE(d.flag_inafecto, 'N') AS flag_inafecto, COALESCE(d.flag_icbper, 'N') AS flag_icbper, " &
+        "CASE WHEN d.flag_icbper = 'S' THEN '7152' WHEN d.flag_inafecto = 'S' THEN '9998' ELSE '1000' END AS codisunat, CASE WHEN d.flag_inafecto = 'S' THEN '3' ELSE '1' END AS tipo_impuesto, " &
         "d.flag_consignacion, d.flag_dscto_preferencial, d.idliquidacion, COALESCE(d.codigo_unimed_sunat, 'NIU') AS codigo_unimed_sunat, d.codigogs1 AS codigoGS1, " &
         "p.codigo_padre, COALESCE(p.codigo_amarre, '') AS codigo_amarre, p.flag_no_kardex, p.flag_donacion, p.codigotemporada AS TemporadaIdItem, 0 AS TipoCompraIdItem, d.precio_unitario_real AS Precio, " &
         "CAST(0 AS numeric(18,4)) AS Oferta, d.porcentaje_descuento AS Dscto, d.porcentaje_descuento, d.porcentaje_descuento AS porc_descuento_back, CAST('N' AS varchar(1)) AS flag_dscto, " &
@@ -164,6 +165,8 @@ Public Class DocumentoVenta_BL
             For Each d In BE_Kardex.Detalles
                 d.Costo_Movimiento *= d.Cantidad : d.Costo_MovimientoD *= d.Cantidad
             Next
+            ' each sale's exit takes the warehouse's next number: the screen keeps one Kardex_BE, which holds the number the last sale's exit took
+            BE_Kardex.Numero_Documento = 0
             Dim idk = Kardex_BL.Nuevo(BE_Kardex, Nothing, Nothing, Nothing, Nothing)
             If idk > 0 Then Datos.Ejecutar("UPDATE kardex SET idtransaccion = @id WHERE idkardex = @k", "@id", id, "@k", idk)
         End If

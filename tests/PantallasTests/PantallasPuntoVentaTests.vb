@@ -468,6 +468,45 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal("S", Ejecutar("SELECT tipo_movimiento FROM kardex WHERE idtransaccion = @id", "@id", id))
     End Sub
 
+    ''' <summary>Quick sales saved from one VentaRapidaRetail (Grabar_Documento_Venta, as Cobrar saves them), each with its reference; gives their idtransaccion.</summary>
+    Private Function VentasRapidas(documento As String, ParamArray referencias() As String) As Integer()
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            For Each referencia In referencias
+                Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                GetType(VentaRapidaRetail).GetField("Codigo_Documento", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(pantalla, documento)
+                Ctl(pantalla, "txtoc").EditValue = referencia
+                pantalla.Grabar_Documento_Venta(False)
+            Next
+        End Using
+        Return referencias.Select(Function(r) CInt(Ejecutar("SELECT idtransaccion FROM cabecera_documento WHERE referencia = @r", "@r", r))).ToArray()
+    End Function
+
+    ''' <summary>A quick electronic boleta (068, Ticket Boleta in the electronic store) is stored as not manual and 95 (VentaRapidaRetailEditLocal) prints it
+    ''' again: the settings doc_comprobante_* held 01/03/07, so 068 was stored as manual, which 95's Imprimir skips; and the lines 95 reads lacked codisunat and
+    ''' tipo_impuesto, which its electronic ticket sums by.</summary>
+    <Fact>
+    Public Sub Boleta_electronica_de_venta_rapida_no_es_manual_y_se_reimprime()
+        Dim id = VentasRapidas("068", "BVE" & Now.Ticks.ToString)(0)
+        Assert.Equal("N", Ejecutar("SELECT flag_docmanual FROM cabecera_documento WHERE idtransaccion = @id", "@id", id))
+        Dim numero = CInt(Ejecutar("SELECT numero_documento FROM cabecera_documento WHERE idtransaccion = @id", "@id", id))
+        Using pantalla As New VentaRapidaRetailEditLocal With {.Codigo_Movimiento_Caja = id, .Codigo_documento = "068"}
+            pantalla.Show()
+            pantalla.Imprimir_Ticket_FT_BV(CStr(id), True)
+        End Using
+        Assert.Single(Directory.GetFiles(Path.Combine(ConfigurationManager.AppSettings("ruta_impresion_pos"), "impresora"), "B003-" & numero.ToString("0000000") & "_*.txt"))
+    End Sub
+
+    ''' <summary>Two sales in a row from one quick-sale screen, which keeps one Kardex_BE for them: each stock exit takes the warehouse's next number
+    ''' (the first exit's number stayed in the object and the second sale reused it).</summary>
+    <Fact>
+    Public Sub Ventas_seguidas_de_una_pantalla_salen_con_numeros_distintos()
+        Dim ids = VentasRapidas("068", "PS1" & Now.Ticks.ToString, "PS2" & Now.Ticks.ToString)
+        Dim numero = Function(id As Integer) CInt(Ejecutar("SELECT numero_documento FROM kardex WHERE idtransaccion = @id", "@id", id))
+        Assert.True(numero(ids(1)) > numero(ids(0)))
+    End Sub
+
     ''' <summary>A currency exchange at the register (CambioDineroEdit new, as the closing and the menu open it): soles out, dollars in at the
     ''' rate of the settings.</summary>
     <Fact>
