@@ -196,13 +196,23 @@ Public Class PantallasInventarioReposicionTests
         Assert.Equal("2 1 3 12 10", Reposicion(3, p))
     End Sub
 
-    ''' <summary>The CD (999) asks 12 of p for the store 001 in the screen's template, imported and processed as a transfer of the type given;
+    ''' <summary>Transferencias (263), Nuevo, type 1: a sheet of its template (Local Origen, Local Destino, sku, cantidad, caja, trf. origen)
+    ''' asking 12 of a product the CD has 10 of gives a transfer for the store with 10 assigned (the import gave no local_destino, trf_origen
+    ''' nor idcategoria, so nothing was written).</summary>
+    <Fact>
+    Public Sub TransferenciasImportaSuPlantillaYGrabaLaTransferencia()
+        Dim p = Producto(Today.AddDays(-1))
+        Assert.Equal("2 1 1 12 10", Reposicion(1, p, New ReposicionesImportar))
+    End Sub
+
+    ''' <summary>The CD (999) asks 12 of p for the store 001 in the screen's template, imported and processed as a transfer of the type given
+    ''' in Importar Reposiciones, or in the screen given (Transferencias, whose template adds caja and trf. origen);
     ''' the transfers of p written: local, origin warehouse, type, quantity asked and assigned.</summary>
-    Private Shared Function Reposicion(tipo As Integer, p As String) As String
+    Private Shared Function Reposicion(tipo As Integer, p As String, Optional Transferencias As Form = Nothing) As String
         Dim hoja = IO.Path.Combine(IO.Path.GetTempPath(), p & ".xlsx")
         Dim plantilla As New DataTable
-        For Each c In {"Local Origen", "Local Destino", "sku", "cantidad"} : plantilla.Columns.Add(c) : Next
-        plantilla.Rows.Add("999", "001", p, "12")
+        For Each c In {"Local Origen", "Local Destino", "sku", "cantidad", "caja", "trf. origen"}.Take(If(Transferencias Is Nothing, 4, 6)) : plantilla.Columns.Add(c) : Next
+        plantilla.Rows.Add({"999", "001", p, "12", "1", Nothing}.Take(plantilla.Columns.Count).ToArray())
         Using g As New DevExpress.XtraGrid.GridControl With {.MainView = New DevExpress.XtraGrid.Views.Grid.GridView, .DataSource = plantilla}
             g.ExportToXlsx(hoja)
         End Using
@@ -215,6 +225,7 @@ Public Class PantallasInventarioReposicionTests
                                                f.Aceptar()
                                                If f.Tag <> "1" Then f.Salir()
                                            Next
+                                           For Each m In Application.OpenForms.OfType(Of MensajeSimple).ToList() : m.Aceptar(True) : Next   ' Transferencias' end
                                        End Sub
         Dim archivo As EventHandler = Sub(s, e)
                                           For Each f In Application.OpenForms.OfType(Of ImportarTransferencias).ToList()
@@ -229,10 +240,10 @@ Public Class PantallasInventarioReposicionTests
             AddHandler t1.Tick, importar
             AddHandler t2.Tick, archivo
             t1.Start() : t2.Start()
-            Using pantalla As New ReposicionesImportar2
+            Using pantalla As Form = If(Transferencias, New ReposicionesImportar2)
                 pantalla.Show()
                 Ctl(pantalla, "cboTipoTransferencia").EditValue = tipo
-                pantalla.Importar()
+                CObj(pantalla).Importar()
                 Confirmando(Sub() Ctl(pantalla, "btnProcesar").PerformClick())
                 Esperar(Function() pantalla.IsDisposed OrElse Not pantalla.Visible)
             End Using
