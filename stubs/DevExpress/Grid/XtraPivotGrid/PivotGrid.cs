@@ -350,7 +350,8 @@ namespace DevExpress.XtraPivotGrid
             }
         }
 
-        void OnListChanged(object sender, ListChangedEventArgs e) { if (building == 0) RefreshData(); }
+        // A change made on another thread (a screen's BackgroundWorker adding columns to the table it shows) is shown on the pivot's own.
+        void OnListChanged(object sender, ListChangedEventArgs e) { if (building == 0) { if (InvokeRequired) BeginInvokeRefresh(); else RefreshData(); } }
 
         void BeginInvokeRefresh() { if (IsHandleCreated) BeginInvoke((Action)RefreshData); else RefreshData(); }
 
