@@ -20,7 +20,8 @@ Public Class Asiento_BL
                 d.Codigo_Documento = CStr(Valor(r, "codigo_documento", "")) : d.Documento = Format(CInt(Valor(r, "numero_serie", 1)), "000") & "-" & CStr(Valor(r, "documento", ""))
                 ' A letter not issued yet (first save) is of the letters' document type, as the credit issues it.
                 If d.Codigo_Documento = "" Then d.Codigo_Documento = Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar")
-                d.Fecha_Vencimiento = CDate(Valor(r, "fecha_vencimiento", BE.Fecha))
+                ' its due date is the one the screen shows and edits (fecha_vence); a reopened credit's letters also carry the saved one
+                d.Fecha_Vencimiento = CDate(Valor(r, "fecha_vence", Valor(r, "fecha_vencimiento", BE.Fecha)))
                 d.IdPersona = BE.IdPersona : d.Tipo_Persona = BE.Tipo_Persona
                 ultima = d
             Next

@@ -332,10 +332,12 @@ Public Class Producto_BL
         If BE.Hijos Is Nothing Then Return
         For Each h In BE.Hijos
             If String.IsNullOrEmpty(h.Codigo_hijo) OrElse CInt(l.Escalar("SELECT COUNT(*) FROM producto WHERE codigo_producto = @h", "@h", h.Codigo_hijo)) > 0 Then Continue For
-            l.Ejecutar("INSERT INTO producto (" & Columnas.Replace("codigo_producto, producto, ", "").Replace("codigo_padre, ", "") & ", codigo_producto, producto, codigo_padre, color, talla) SELECT " &
-                       Columnas.Replace("codigo_producto, producto, ", "").Replace("codigo_padre, ", "") & ", @h, COALESCE(@d, producto), codigo_producto, @color, " &
+            ' a child is not a parent (flag_padre N, as the pickers of sellable products ask), and its colour and size are its items' names
+            Dim copia = Columnas.Replace("codigo_producto, producto, ", "").Replace("codigo_padre, ", "").Replace("flag_padre, ", "")
+            l.Ejecutar("INSERT INTO producto (" & copia & ", codigo_producto, producto, codigo_padre, flag_padre, color, talla) SELECT " &
+                       copia & ", @h, COALESCE(@d, producto), codigo_producto, 'N', COALESCE(@color, (SELECT i.item FROM caracteristica_item i WHERE i.iditem = @idcolor)), " &
                        "COALESCE(@tallas, (SELECT i.item FROM caracteristica_item i WHERE i.iditem = @talla)) FROM producto WHERE codigo_producto = @c",
-                       "@h", h.Codigo_hijo, "@d", h.Descripcion, "@color", If(h.Color, h.Colores), "@tallas", h.Tallas, "@talla", h.Iditem_talla, "@c", BE.Codigo_Producto)
+                       "@h", h.Codigo_hijo, "@d", h.Descripcion, "@color", If(h.Color, h.Colores), "@idcolor", h.Iditem_color, "@tallas", h.Tallas, "@talla", h.Iditem_talla, "@c", BE.Codigo_Producto)
             l.Ejecutar(Nombres, "@Codigo_Producto", h.Codigo_hijo)
             l.Ejecutar("INSERT INTO producto_caracteristica (codigo_producto, idcaracteristica, iditem) SELECT @h, i.idcaracteristica, i.iditem FROM caracteristica_item i " &
                        "WHERE i.iditem IN (@talla, @color)", "@h", h.Codigo_hijo, "@talla", h.Iditem_talla, "@color", h.Iditem_color)

@@ -102,6 +102,8 @@ Public Class FinanzasContabilidadTests
         TB_Cuota.Rows(0)("cuota") = 1 : TB_Cuota.Rows(0)("documento") = "1" : TB_Cuota.Rows(0)("importe") = 40D : TB_Cuota.Rows(0)("fecha_vence") = New Date(2026, 10, 1)
         Dim Vou = Asiento_BL.Asiento_Documento_Letra_x_Cobrar(New Credito_BE With {.Fecha = New Date(2026, 9, 1), .Tipo_Cambio = 3.75D, .Codigo_Moneda = "01", .Glosa = "LETRAS"}, Nothing, TB_Cuota)
         Assert.Equal("001-1", Vou.Detalles.Single().Documento)
+        ' and its due date is the letter's (it was the voucher's date)
+        Assert.Equal(New Date(2026, 10, 1), Vou.Detalles.Single().Fecha_Vencimiento)
     End Sub
 
     <Fact>

@@ -161,8 +161,9 @@ Public Class PantallasOtrasTests
                 Next
                 pantalla.Grabar()
             End Using
-            Assert.Equal("POLO BLANCO L,POLO BLANCO M,POLO ROJO L,POLO ROJO M",
-                         Ejecutar("SELECT string_agg(producto, ',' ORDER BY producto) FROM producto WHERE codigo_padre = @c AND codigo_producto <> @c", "@c", cod))
+            ' each child is a sellable product (not a parent) with its colour and size (issue 73 walk: they came as parents with no colour)
+            Assert.Equal("POLO BLANCO L/BLANCO/L/N,POLO BLANCO M/BLANCO/M/N,POLO ROJO L/ROJO/L/N,POLO ROJO M/ROJO/M/N",
+                         Ejecutar("SELECT string_agg(producto || '/' || color || '/' || talla || '/' || flag_padre, ',' ORDER BY producto) FROM producto WHERE codigo_padre = @c AND codigo_producto <> @c", "@c", cod))
         Finally
             BorrarTela(cod)
         End Try
