@@ -365,6 +365,7 @@ Partial Public Class VentaRapidaRetail
             Aux_Desc = "CLIENTES VARIOS"
             Aux_Direccion = ""
             Aux_Identidad = ""
+            Aux_Tipo_Identidad = ""
             Vend_Desc = ""
             Documento_Manual = ""
             If ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then

@@ -93,8 +93,10 @@ Partial Class VentaRapidaRetailEdit
         Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.barDockControlBottom.Manager = Me.BarManager1
         Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Width = 0
         Me.barDockControlLeft.Manager = Me.BarManager1
         Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Width = 0
         Me.barDockControlRight.Manager = Me.BarManager1
         Me.Bar1.BarName = "Bar1"
         Me.Bar1.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
@@ -156,134 +158,116 @@ Partial Class VentaRapidaRetailEdit
         Me.GridColumn1.FieldName = "stock"
         Me.GridColumn1.Visible = True
         Me.GridColumn1.VisibleIndex = 10
-        Me.lbGeneral.Location = New System.Drawing.Point(12, 40)
+        Me.lbGeneral.Location = New System.Drawing.Point(12, 36)
         Me.lbGeneral.Name = "lbGeneral"
-        Me.lbGeneral.Size = New System.Drawing.Size(240, 22)
-        Me.lbGeneral.Text = "General"
-        Me.DockPanel1.Location = New System.Drawing.Point(272, 40)
-        Me.DockPanel1.Name = "DockPanel1"
-        Me.DockPanel1.Size = New System.Drawing.Size(240, 22)
-        Me.DockPanel1_Container.Location = New System.Drawing.Point(532, 40)
-        Me.DockPanel1_Container.Name = "DockPanel1_Container"
-        Me.DockPanel1_Container.Size = New System.Drawing.Size(240, 22)
-        Me.DockPanel2.Location = New System.Drawing.Point(12, 70)
-        Me.DockPanel2.Name = "DockPanel2"
-        Me.DockPanel2.Size = New System.Drawing.Size(240, 22)
-        Me.DockPanel2_Container.Location = New System.Drawing.Point(272, 70)
-        Me.DockPanel2_Container.Name = "DockPanel2_Container"
-        Me.DockPanel2_Container.Size = New System.Drawing.Size(240, 22)
-        Me.cmdSalir.Location = New System.Drawing.Point(532, 70)
-        Me.cmdSalir.Name = "cmdSalir"
-        Me.cmdSalir.Size = New System.Drawing.Size(240, 22)
-        Me.cmdSalir.Text = "Salir"
-        Me.lbSoles.Location = New System.Drawing.Point(12, 100)
-        Me.lbSoles.Name = "lbSoles"
-        Me.lbSoles.Size = New System.Drawing.Size(240, 22)
-        Me.lbSoles.Text = "Soles"
-        Me.lbDolares.Location = New System.Drawing.Point(272, 100)
-        Me.lbDolares.Name = "lbDolares"
-        Me.lbDolares.Size = New System.Drawing.Size(240, 22)
-        Me.lbDolares.Text = "Dolares"
-        Me.RibbonControl2.Location = New System.Drawing.Point(532, 100)
-        Me.RibbonControl2.Name = "RibbonControl2"
-        Me.RibbonControl2.Size = New System.Drawing.Size(240, 22)
-        Me.UcLetras.Location = New System.Drawing.Point(12, 130)
-        Me.UcLetras.Name = "UcLetras"
-        Me.UcLetras.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl13.Location = New System.Drawing.Point(272, 130)
-        Me.LabelControl13.Name = "LabelControl13"
-        Me.LabelControl13.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl13.Text = "Dscto. % :"
-        Me.txtDscto.Location = New System.Drawing.Point(532, 130)
-        Me.txtDscto.Name = "txtDscto"
-        Me.txtDscto.Size = New System.Drawing.Size(240, 22)
-        Me.lbFecha.Location = New System.Drawing.Point(12, 160)
+        Me.lbGeneral.Text = "Cliente :"
+        Me.busGeneral.Location = New System.Drawing.Point(80, 33)
+        Me.busGeneral.Name = "busGeneral"
+        Me.busGeneral.Size = New System.Drawing.Size(380, 22)
+        Me.lbFecha.Location = New System.Drawing.Point(12, 69)
         Me.lbFecha.Name = "lbFecha"
-        Me.lbFecha.Size = New System.Drawing.Size(240, 22)
-        Me.lbFecha.Text = "Fecha"
-        Me.lbCaja.Location = New System.Drawing.Point(272, 160)
-        Me.lbCaja.Name = "lbCaja"
-        Me.lbCaja.Size = New System.Drawing.Size(240, 22)
-        Me.lbCaja.Text = "Caja"
-        Me.deFecha.Location = New System.Drawing.Point(532, 160)
+        Me.lbFecha.Text = "Fecha :"
+        Me.deFecha.Location = New System.Drawing.Point(60, 66)
         Me.deFecha.Name = "deFecha"
-        Me.deFecha.Size = New System.Drawing.Size(240, 22)
-        Me.cbCaja.Location = New System.Drawing.Point(12, 190)
+        Me.deFecha.Size = New System.Drawing.Size(110, 22)
+        Me.lbCaja.Location = New System.Drawing.Point(180, 69)
+        Me.lbCaja.Name = "lbCaja"
+        Me.lbCaja.Text = "Caja :"
+        Me.cbCaja.Location = New System.Drawing.Point(220, 66)
         Me.cbCaja.Name = "cbCaja"
         Me.cbCaja.Properties.DisplayMember = "descripcion"
         Me.cbCaja.Properties.ValueMember = "indice"
-        Me.cbCaja.Size = New System.Drawing.Size(240, 22)
-        Me.txtNroCorrelativo_TouchPanel.Location = New System.Drawing.Point(272, 190)
-        Me.txtNroCorrelativo_TouchPanel.Name = "txtNroCorrelativo_TouchPanel"
-        Me.txtNroCorrelativo_TouchPanel.Size = New System.Drawing.Size(240, 22)
-        Me.txtSerie_TouchPanel.Location = New System.Drawing.Point(532, 190)
-        Me.txtSerie_TouchPanel.Name = "txtSerie_TouchPanel"
-        Me.txtSerie_TouchPanel.Size = New System.Drawing.Size(240, 22)
-        Me.txtSerie.Location = New System.Drawing.Point(12, 220)
-        Me.txtSerie.Name = "txtSerie"
-        Me.txtSerie.Size = New System.Drawing.Size(240, 22)
-        Me.txtNroCorrelativo.Location = New System.Drawing.Point(272, 220)
-        Me.txtNroCorrelativo.Name = "txtNroCorrelativo"
-        Me.txtNroCorrelativo.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl12.Location = New System.Drawing.Point(532, 220)
+        Me.cbCaja.Size = New System.Drawing.Size(150, 22)
+        Me.LabelControl12.Location = New System.Drawing.Point(380, 69)
         Me.LabelControl12.Name = "LabelControl12"
-        Me.LabelControl12.Size = New System.Drawing.Size(240, 22)
         Me.LabelControl12.Text = "Doc. :"
-        Me.LabelControl17.Location = New System.Drawing.Point(12, 250)
-        Me.LabelControl17.Name = "LabelControl17"
-        Me.LabelControl17.Size = New System.Drawing.Size(240, 22)
-        Me.LabelControl17.Text = "Total :"
-        Me.VGridControl1.Location = New System.Drawing.Point(272, 250)
-        Me.VGridControl1.Name = "VGridControl1"
-        Me.VGridControl1.Size = New System.Drawing.Size(240, 22)
-        Me.peFoto.Location = New System.Drawing.Point(532, 250)
-        Me.peFoto.Name = "peFoto"
-        Me.peFoto.Size = New System.Drawing.Size(240, 22)
-        Me.busGeneral.Location = New System.Drawing.Point(12, 280)
-        Me.busGeneral.Name = "busGeneral"
-        Me.busGeneral.Size = New System.Drawing.Size(240, 22)
-        Me.PanelControl2.Location = New System.Drawing.Point(12, 620)
-        Me.PanelControl2.Name = "PanelControl2"
-        Me.PanelControl2.Size = New System.Drawing.Size(760, 300)
-        Me.GridControl1.Location = New System.Drawing.Point(12, 310)
+        Me.txtSerie.Location = New System.Drawing.Point(420, 66)
+        Me.txtSerie.Name = "txtSerie"
+        Me.txtSerie.Size = New System.Drawing.Size(50, 22)
+        Me.txtNroCorrelativo.Location = New System.Drawing.Point(474, 66)
+        Me.txtNroCorrelativo.Name = "txtNroCorrelativo"
+        Me.txtNroCorrelativo.Size = New System.Drawing.Size(90, 22)
+        Me.txtSerie_TouchPanel.Location = New System.Drawing.Point(420, 66)
+        Me.txtSerie_TouchPanel.Name = "txtSerie_TouchPanel"
+        Me.txtSerie_TouchPanel.Size = New System.Drawing.Size(50, 22)
+        Me.txtNroCorrelativo_TouchPanel.Location = New System.Drawing.Point(474, 66)
+        Me.txtNroCorrelativo_TouchPanel.Name = "txtNroCorrelativo_TouchPanel"
+        Me.txtNroCorrelativo_TouchPanel.Size = New System.Drawing.Size(90, 22)
+        Me.LabelControl13.Location = New System.Drawing.Point(575, 69)
+        Me.LabelControl13.Name = "LabelControl13"
+        Me.LabelControl13.Text = "Dscto. % :"
+        Me.txtDscto.Location = New System.Drawing.Point(640, 66)
+        Me.txtDscto.Name = "txtDscto"
+        Me.txtDscto.Size = New System.Drawing.Size(72, 22)
+        Me.GridControl1.Location = New System.Drawing.Point(12, 100)
         Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.Size = New System.Drawing.Size(760, 300)
-        Me.SplitContainerControl1.Location = New System.Drawing.Point(12, 930)
-        Me.SplitContainerControl1.Name = "SplitContainerControl1"
-        Me.SplitContainerControl1.Size = New System.Drawing.Size(760, 300)
-        Me.Controls.Add(Me.lbGeneral)
-        Me.Controls.Add(Me.DockPanel1)
-        Me.DockPanel1.Controls.Add(Me.DockPanel1_Container)
-        Me.Controls.Add(Me.DockPanel2)
+        Me.GridControl1.Size = New System.Drawing.Size(700, 465)
+        Me.GridControl1.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.UcLetras.Location = New System.Drawing.Point(12, 100)
+        Me.UcLetras.Name = "UcLetras"
+        Me.UcLetras.Visible = False
+        Me.LabelControl17.Location = New System.Drawing.Point(12, 580)
+        Me.LabelControl17.Name = "LabelControl17"
+        Me.LabelControl17.Text = "Total :"
+        Me.LabelControl17.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Me.lbSoles.Location = New System.Drawing.Point(100, 572)
+        Me.lbSoles.Name = "lbSoles"
+        Me.lbSoles.Text = "S/ 0.00"
+        Me.lbSoles.Appearance.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Bold)
+        Me.lbSoles.Appearance.Options.UseFont = True
+        Me.lbSoles.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Me.lbDolares.Location = New System.Drawing.Point(360, 572)
+        Me.lbDolares.Name = "lbDolares"
+        Me.lbDolares.Text = "US$ 0.00"
+        Me.lbDolares.Appearance.Font = New System.Drawing.Font("Arial", 18.0!, System.Drawing.FontStyle.Bold)
+        Me.lbDolares.Appearance.Options.UseFont = True
+        Me.lbDolares.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left, System.Windows.Forms.AnchorStyles)
+        Me.cmdSalir.Location = New System.Drawing.Point(612, 574)
+        Me.cmdSalir.Name = "cmdSalir"
+        Me.cmdSalir.Size = New System.Drawing.Size(100, 26)
+        Me.cmdSalir.Text = "Salir"
+        Me.cmdSalir.Anchor = CType(System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.DockPanel2.Dock = DevExpress.XtraBars.Docking.DockingStyle.Right
+        Me.DockPanel2.Name = "DockPanel2"
+        Me.DockPanel2.Width = 270
+        Me.DockPanel2.Text = "Cliente"
         Me.DockPanel2.Controls.Add(Me.DockPanel2_Container)
-        Me.Controls.Add(Me.cmdSalir)
+        Me.DockPanel2_Container.Name = "DockPanel2_Container"
+        Me.peFoto.Dock = System.Windows.Forms.DockStyle.Top
+        Me.peFoto.Name = "peFoto"
+        Me.peFoto.Height = 160
+        Me.VGridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.VGridControl1.Name = "VGridControl1"
+        Me.DockPanel2_Container.Controls.Add(Me.VGridControl1)
+        Me.DockPanel2_Container.Controls.Add(Me.peFoto)
+        Me.DockPanel1.Controls.Add(Me.DockPanel1_Container)
+        Me.DockPanel1.Name = "DockPanel1"
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.UcLetras)
+        Me.Controls.Add(Me.lbGeneral)
+        Me.Controls.Add(Me.busGeneral)
         Me.Controls.Add(Me.lbSoles)
         Me.Controls.Add(Me.lbDolares)
-        Me.Controls.Add(Me.PanelControl2)
-        Me.Controls.Add(Me.GridControl1)
-        Me.Controls.Add(Me.RibbonControl2)
-        Me.Controls.Add(Me.UcLetras)
+        Me.Controls.Add(Me.cmdSalir)
         Me.Controls.Add(Me.LabelControl13)
         Me.Controls.Add(Me.txtDscto)
+        Me.Controls.Add(Me.DockPanel2)
         Me.Controls.Add(Me.lbFecha)
-        Me.Controls.Add(Me.lbCaja)
         Me.Controls.Add(Me.deFecha)
+        Me.Controls.Add(Me.lbCaja)
         Me.Controls.Add(Me.cbCaja)
-        Me.Controls.Add(Me.txtNroCorrelativo_TouchPanel)
-        Me.Controls.Add(Me.txtSerie_TouchPanel)
+        Me.Controls.Add(Me.LabelControl12)
         Me.Controls.Add(Me.txtSerie)
         Me.Controls.Add(Me.txtNroCorrelativo)
-        Me.Controls.Add(Me.LabelControl12)
+        Me.Controls.Add(Me.txtSerie_TouchPanel)
+        Me.Controls.Add(Me.txtNroCorrelativo_TouchPanel)
         Me.Controls.Add(Me.LabelControl17)
-        Me.Controls.Add(Me.VGridControl1)
-        Me.Controls.Add(Me.peFoto)
-        Me.Controls.Add(Me.SplitContainerControl1)
-        Me.Controls.Add(Me.busGeneral)
         Me.Controls.Add(Me.barDockControlTop)
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
-        Me.ClientSize = New System.Drawing.Size(784, 1280)
+        Me.UcLetras.BringToFront()
+        Me.ClientSize = New System.Drawing.Size(1000, 610)
         Me.Name = "VentaRapidaRetailEdit"
         Me.Text = "Venta Rapida Retail Edit"
         Me.ResumeLayout(False)

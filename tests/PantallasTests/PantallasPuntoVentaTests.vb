@@ -512,6 +512,31 @@ Public Class PantallasPuntoVentaTests
         Assert.True(numero(ids(1)) > numero(ids(0)))
     End Sub
 
+    ''' <summary>A factura to the RUC customer 15, then on the same quick-sale screen a boleta for the walk-in customer: Validar_Documento takes
+    ''' the boleta (Limpiar left the customer's identity type at the RUC's "01", so it was refused), and the boleta is stored with the seeded generic
+    ''' customer (codigo_auxiliar_pos was 00000000, so it was stored with idpersona 0 and no name).</summary>
+    <Fact>
+    Public Sub Boleta_al_cliente_generico_tras_una_factura_en_la_misma_pantalla()
+        Dim referencia = "BCG" & Now.Ticks.ToString
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Dim documento = GetType(VentaRapidaRetail).GetField("Codigo_Documento", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            Ctl(pantalla, "btnCliente").Checked = True
+            Ctl(pantalla, "busGeneral").Codigo = "15"
+            Assert.True(pantalla.Validar_Documento("067"))
+            documento.SetValue(pantalla, "067")
+            pantalla.Grabar_Documento_Venta(False)
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            Assert.True(pantalla.Validar_Documento("068"))
+            documento.SetValue(pantalla, "068")
+            Ctl(pantalla, "txtoc").EditValue = referencia
+            pantalla.Grabar_Documento_Venta(False)
+        End Using
+        Assert.Equal("CLIENTES VARIOS", Ejecutar("SELECT p.persona FROM cabecera_documento c JOIN persona p ON p.idpersona = c.idpersona WHERE c.referencia = @r", "@r", referencia))
+    End Sub
+
     ''' <summary>A currency exchange at the register (CambioDineroEdit new, as the closing and the menu open it): soles out, dollars in at the
     ''' rate of the settings.</summary>
     <Fact>
