@@ -429,6 +429,7 @@ Public Class DocumentoVenta_BL
         Dim BE = Datos.Llenar(dt.Rows(0), New DocumentoVenta_BE)
         BE.Flag_pos_manual = CStr(If(dt.Rows(0)("flag_docmanual"), "N"))
         BE.Flag_DocManual = BE.Flag_pos_manual
+        BE.Importe_igv = BE.Importe_Impuesto ' the tax as the reprinted electronic ticket gives it (OP. I.G.V.)
         Return BE
     End Function
 

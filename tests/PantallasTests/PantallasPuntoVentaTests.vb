@@ -426,6 +426,20 @@ Public Class PantallasPuntoVentaTests
         Assert.Contains(" " & BE.Documento, File.ReadAllText(ticket))
     End Sub
 
+    ''' <summary>95 (VentaRapidaRetailEditLocal) reprints an electronic quick sale with its IGV (OP. I.G.V.), which the header it loads gave as 0.</summary>
+    <Fact>
+    Public Sub Reimpresion_de_venta_rapida_lleva_su_igv()
+        Dim BE = Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59))
+        BE.Codigo_Documento = "068"
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+        Using pantalla As New VentaRapidaRetailEditLocal With {.Codigo_Movimiento_Caja = id, .Codigo_documento = "068"}
+            pantalla.Show()
+            pantalla.Imprimir_Ticket_FT_BV(CStr(id), True)
+        End Using
+        Dim ticket = New DirectoryInfo(Path.Combine(ConfigurationManager.AppSettings("ruta_impresion_pos"), "impresora")).GetFiles("B*.txt").OrderBy(Function(f) f.LastWriteTime).Last()
+        Assert.Matches("OP\. I\.G\.V\. S/ +9\.00", File.ReadAllText(ticket.FullName))
+    End Sub
+
     ''' <summary>Paying with points (setting flag_pago_puntos S): the customer picked in the quick sale brings its card's balance, points are applied
     ''' and the total the sale charges (S_Total, as Cobrar hands it to the payment dialog) is net of them. The card of the demo customer 15 first earns
     ''' points on a sale (as Grabar_Documento_Venta saves it).</summary>
