@@ -101,19 +101,22 @@ Public Class ConsultasVentasCaja_BL
             donde & " ORDER BY a.fecha_documento, a.codigo_movimiento_caja", par.ToArray()), "Ticket", "Vta.Per.")
     End Function
 
+    ''' <summary>A line's quantity, returned (negative) on a credit note, whose amounts are stored negative.</summary>
+    Private Const Signado As String = "l.cantidad * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END"
+
     ''' <summary>Lines sold of the brand (0: all) between the dates and hours ("HH:mm").</summary>
     Public Shared Function ProductosVendidosDetallado(ByVal Codigo_Marca As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal HoraIni As Object, ByVal HoraFin As Object) As DataTable
         Return Datos.Tabla(Vendidos(Codigo_Marca, HoraIni, HoraFin, "c.documento, c.fecha_documento, CAST(c.fecha_creacion AS time(0)) AS fecha_hora_creacion, l.codigo_producto, p.producto, " &
-                           "l.cantidad, l.precio_unitario, l.precio_unitario_real AS pre_publico, l.porcentaje_descuento, l.glosa_descuento, l.importe_total, " & Clases & ", " & StockFecha, "") &
+                           Signado & " AS cantidad, l.precio_unitario, l.precio_unitario_real AS pre_publico, l.porcentaje_descuento, l.glosa_descuento, l.importe_total, " & Clases & ", " & StockFecha, "") &
                            " ORDER BY c.fecha_documento",
                            Horas(Codigo_Marca, Desde, Hasta, HoraIni, HoraFin))
     End Function
 
     ''' <summary>Products sold of the brand (0: all) between the dates and hours, summed per product.</summary>
     Public Shared Function ProductosVendidosResumen(ByVal Codigo_Marca As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal HoraIni As Object, ByVal HoraFin As Object) As DataTable
-        Return Datos.Tabla(Vendidos(Codigo_Marca, HoraIni, HoraFin, "l.codigo_producto, p.producto, SUM(l.cantidad) AS cantidad, SUM(l.importe_total) AS importe_total, " &
-                           "MAX(l.precio_unitario_real) AS pre_publico, CASE WHEN SUM(l.cantidad * l.precio_unitario_real) = 0 THEN 0 ELSE " &
-                           "100 - 100 * SUM(l.importe_total) / SUM(l.cantidad * l.precio_unitario_real) END AS porcentaje_descuento_general, SUM(l.importe_total) AS importe_total_general, " &
+        Return Datos.Tabla(Vendidos(Codigo_Marca, HoraIni, HoraFin, "l.codigo_producto, p.producto, SUM(" & Signado & ") AS cantidad, SUM(l.importe_total) AS importe_total, " &
+                           "MAX(l.precio_unitario_real) AS pre_publico, CASE WHEN SUM(" & Signado & " * l.precio_unitario_real) = 0 THEN 0 ELSE " &
+                           "100 - 100 * SUM(l.importe_total) / SUM(" & Signado & " * l.precio_unitario_real) END AS porcentaje_descuento_general, SUM(l.importe_total) AS importe_total_general, " &
                            Clases & ", " & StockFecha, " GROUP BY l.codigo_producto, p.producto, p.categoria, p.linea, p.marca, p.temporada, c.idsucursal, s.sucursal") & " ORDER BY p.producto", Horas(Codigo_Marca, Desde, Hasta, HoraIni, HoraFin))
     End Function
 

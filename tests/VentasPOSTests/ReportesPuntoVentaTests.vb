@@ -39,6 +39,18 @@ Public Class ReportesPuntoVentaTests
         Assert.Empty(VentasBI_BL.AnalisisVentas(Today, Today, Nothing, 0).Select("codigo_producto IS NULL OR codigo_producto = ''"))
     End Sub
 
+    ''' <summary>A credit note's line is a unit returned: products sold (79) count it off, as its amount is.</summary>
+    <Fact>
+    Public Sub Nota_de_credito_descuenta_sus_unidades_de_los_productos_vendidos()
+        Dim vendidos = Function() CDec(If(ConsultasVentasCaja_BL.ProductosVendidosResumen(0, Today, Today, "00", "23").Compute("SUM(cantidad)", "codigo_producto = '" & Venta.Producto & "'"), 0))
+        Dim antes = vendidos()
+        DocumentoVenta_BL.NuevoComercial(Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10)), Nothing, Nothing)
+        Dim nota = Venta.Nueva(-10, Today, "0001")
+        nota.Flag_notacredito = "S"
+        DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
+        Assert.Equal(antes, vendidos())
+    End Sub
+
     <Fact>
     Public Sub Comisiones_del_vendedor_cuentan_sus_ventas_al_contado()
         Dim antes = UnidadesContado()
