@@ -522,7 +522,7 @@ Public Class PantallasPuntoVentaTests
     <Fact>
     Public Sub Ventas_seguidas_de_una_pantalla_salen_con_numeros_distintos()
         Dim ids = VentasRapidas("068", "PS1" & Now.Ticks.ToString, "PS2" & Now.Ticks.ToString)
-        Dim numero = Function(id As Integer) CInt(Ejecutar("SELECT numero_documento FROM kardex WHERE idtransaccion = @id", "@id", id))
+        Dim numero = Function(id As Integer) CInt(Ejecutar("SELECT numero_documento FROM kardex WHERE idtransaccion = @id ORDER BY idkardex DESC", "@id", id))
         Assert.True(numero(ids(1)) > numero(ids(0)))
     End Sub
 
