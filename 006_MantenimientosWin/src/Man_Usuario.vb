@@ -75,7 +75,7 @@ Public Class Man_Usuario
 
     Sub Actualizar()
         Try
-            GridControl1.DataSource = Usuario_BL.Lista_CB("")
+            GridControl1.DataSource = Usuario_BL.Listar_Todos()
             GridView2.BestFitColumns()
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)

@@ -1,10 +1,10 @@
 ''' <summary>Groups of users (erp_grupo, members in erp_grupo_usuario).</summary>
 Public Class Erp_Grupo_BL
 
-    ''' <summary>Groups with their users (idgrupo, grupo, codigo_estado, idauditoria, codigo_usuario, nombre, cargo);
+    ''' <summary>Groups with their users (idgrupo, grupo, codigo_estado as the number 1 active / 2 inactive that Grupos' Activo check takes, idauditoria, codigo_usuario, nombre, cargo);
     ''' Filtro is given SQL over a (group) and c (user).</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.idgrupo, a.grupo, a.obs, CASE WHEN a.idestado = 1 THEN '01' ELSE '02' END AS codigo_estado, a.idauditoria, " &
+        Return Datos.Tabla("SELECT a.idgrupo, a.grupo, a.obs, CASE WHEN a.idestado = 1 THEN 1 ELSE 2 END AS codigo_estado, a.idauditoria, " &
                            "c.codigo_usuario, c.nombre, c.cargo FROM erp_grupo a LEFT JOIN erp_grupo_usuario b ON b.idgrupo = a.idgrupo " &
                            "LEFT JOIN usuario c ON c.codigo_usuario = b.codigo_usuario WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY a.grupo, c.nombre")
     End Function

@@ -62,7 +62,7 @@ Public Class UsuarioBL
         Using l As New Datos.Lote
             If Nuevo Then
                 l.Ejecutar("INSERT INTO usuario (codigo_usuario, clave, nombre, cargo, codigo_estado, email, telefonos, flag_elige_proyecto, flag_elige_franquiciador, idauditoria) " &
-                           "VALUES (@Codigo_Usuario, @Clave, @Nombre, @Cargo, '01', @Email, @Telefonos, COALESCE(@Flag_Elige_Proyecto, 'N'), " &
+                           "VALUES (@Codigo_Usuario, @Clave, @Nombre, @Cargo, COALESCE(@Codigo_Estado, '01'), @Email, @Telefonos, COALESCE(@Flag_Elige_Proyecto, 'N'), " &
                            "COALESCE(@Flag_Elige_Franquiciador, 'N'), COALESCE(@IdAuditoria, 0))", p)
             ElseIf l.Ejecutar("UPDATE usuario SET clave = @Clave, nombre = @Nombre, cargo = @Cargo, email = @Email, telefonos = COALESCE(@Telefonos, telefonos), " &
                               "flag_elige_proyecto = COALESCE(@Flag_Elige_Proyecto, flag_elige_proyecto), flag_elige_franquiciador = COALESCE(@Flag_Elige_Franquiciador, " &

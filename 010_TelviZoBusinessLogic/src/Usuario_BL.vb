@@ -5,10 +5,16 @@ Public Class Usuario_BL
         Return Datos.Obtener(Of Usuario_BE)("SELECT codigo_usuario, clave, nombre, cargo, codigo_estado, email, telefonos, idauditoria FROM usuario WHERE codigo_usuario = @u", "@u", Codigo_Usuario)
     End Function
 
-    ''' <summary>Active users (codigo_usuario, nombre, cargo, email, and codigo_estado as the number 1 that Usuarios' Activo check takes for ticked);
-    ''' Filtro is given SQL over alias a.</summary>
+    ''' <summary>Active users to pick (codigo_usuario, nombre, cargo, email, codigo_estado as the number 1); Filtro is given SQL over alias a.</summary>
     Public Shared Function Lista_CB(ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.codigo_usuario, a.nombre, a.cargo, a.email, CAST(a.codigo_estado AS int) AS codigo_estado FROM usuario a WHERE a.codigo_estado = '01'" & Datos.Filtro(Filtro) & " ORDER BY a.nombre")
+    End Function
+
+    ''' <summary>Every user for Usuarios (Man_Usuario), inactive ones too, a row per group it belongs to (grupo), with idauditoria and
+    ''' codigo_estado as the number (1 active, 2 inactive) its Activo check and row colours take.</summary>
+    Public Shared Function Listar_Todos() As DataTable
+        Return Datos.Tabla("SELECT a.codigo_usuario, a.nombre, a.cargo, a.email, g.grupo, a.idauditoria, CAST(a.codigo_estado AS int) AS codigo_estado FROM usuario a " &
+                           "LEFT JOIN erp_grupo_usuario b ON b.codigo_usuario = a.codigo_usuario LEFT JOIN erp_grupo g ON g.idgrupo = b.idgrupo ORDER BY a.nombre, a.codigo_usuario, g.grupo")
     End Function
 
     Public Shared Function Nuevo(ByVal BE As Usuario_BE, ByVal Grupos As List(Of Erp_Grupo_BE)) As Boolean

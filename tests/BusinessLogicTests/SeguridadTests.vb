@@ -24,4 +24,15 @@ Public Class SeguridadTests
         End Try
     End Sub
 
+    ''' <summary>A new user saved with Activo unticked (Man_Usuario_Edit gives codigo_estado '02') is saved inactive: it was always saved '01'.</summary>
+    <Fact>
+    Public Sub Usuario_nuevo_guarda_su_estado()
+        Usuario_BL.Nuevo(New Usuario_BE With {.Codigo_Usuario = "T_INACTIVO2", .Clave = "x", .Nombre = "T", .Codigo_Estado = "02"}, Nothing)
+        Try
+            Assert.Equal("02", Usuario_BL.Obtener("T_INACTIVO2").Codigo_Estado)
+        Finally
+            UsuarioBL.Eliminar("T_INACTIVO2")
+        End Try
+    End Sub
+
 End Class

@@ -332,6 +332,43 @@ Public Class ComercialTests
         End Using
     End Sub
 
+    ''' <summary>Usuarios lists an inactive user too, a row per group, with its state 2 and audit: the list gave active users only, without grupo nor idauditoria.</summary>
+    <Fact>
+    Public Sub UsuariosListaAlUsuarioInactivoConSuGrupo()
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Usuario_BL.Nuevo(New Usuario_BE With {.Codigo_Usuario = "T_INACTIVO", .Clave = "x", .Nombre = "T", .Codigo_Estado = "02"}, New List(Of Erp_Grupo_BE) From {New Erp_Grupo_BE With {.IdGrupo = 2}})
+        Try
+            Using pantalla As New Man_Usuario
+                pantalla.Show()
+                Dim vista = Ctl(pantalla, "GridView2")
+                Dim fila = Enumerable.Range(0, vista.RowCount).Single(Function(i) CStr(vista.GetRowCellValue(i, "codigo_usuario")) = "T_INACTIVO")
+                Assert.Equal("False", vista.GetRowCellDisplayText(fila, "codigo_estado"))
+                Assert.Equal("VENTAS", vista.GetRowCellValue(fila, "grupo"))
+                Assert.Equal(Usuario_BL.Obtener("T_INACTIVO").IdAuditoria, vista.GetRowCellValue(fila, "idauditoria"))
+            End Using
+        Finally
+            UsuarioBL.Eliminar("T_INACTIVO")
+        End Try
+    End Sub
+
+    ''' <summary>Grupos' Activo check (ValueChecked 1, ValueUnchecked 2) is unticked for an inactive group: the list gave codigo_estado as the text '02'.</summary>
+    <Fact>
+    Public Sub GruposDesmarcaActivoAlGrupoInactivo()
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Dim BE As New Erp_Grupo_BE With {.Grupo = "T_GRUPO INACTIVO", .IdEstado = 2, .Detalles = New List(Of Erp_Grupo_BE.DetalleBE)}
+        Erp_Grupo_BL.Nuevo(BE)
+        Try
+            Using pantalla As New Man_Erp_Grupo
+                pantalla.Show()
+                Dim vista = Ctl(pantalla, "GridView2")
+                Dim fila = Enumerable.Range(0, vista.RowCount).Single(Function(i) CStr(vista.GetRowCellValue(i, "grupo")) = BE.Grupo)
+                Assert.Equal("False", vista.GetRowCellDisplayText(fila, "codigo_estado"))
+            End Using
+        Finally
+            Erp_Grupo_BL.Elimina(BE.IdGrupo)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DocumentoDeVentaNuevoSinDocumentoMarcaYDesmarcaConsignacionYMuestraSusLineas()
         Using pantalla As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "", .Flag_consignacion = "N"}
