@@ -266,6 +266,22 @@ Public Class PantallasOtrasTests
                                                    "JOIN detalle_documento d ON d.idtransaccion = c.idtransaccion WHERE d.idpedido = @p GROUP BY c.idvendedor, c.porcentaje_descuento", "@p", b.IDPEDIDO)))
     End Sub
 
+    ''' <summary>GeneraDocMasivos (66) invoices an order's global discount (PedidosEdit keeps it in DESCUENTO_IMPORTE, net, and takes it
+    ''' with IGV off the order's total): the invoice carries it with IGV and comes to the order's total.</summary>
+    <Fact>
+    Public Sub GeneraDocMasivosFacturaElDescuentoGlobalDelPedido()
+        Dim ped As New Pedidos_BE With {.IDPERSONA = 3, .IDALMACEN = 1, .IDSUCURSAL = 1, .IDPEDIDO_TIPO = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .FLAG_PRECIO_IMPONIBLE = "N",
+            .PORCENTAJE_IMPUESTO = 18, .DESCUENTO_IMPORTE = 5D, .IMPORTE_TOTAL = 173.9D,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 89.9D, .PRECIO_PUBLICO = 76.1864D, .IMPORTE_TOTAL = 179.8D}})}
+        Aprobado(ped)
+        Using pantalla As New GeneraDocMasivos
+            pantalla.Show()
+            Elegido(pantalla, ped)
+            Facturado(pantalla)
+        End Using
+        Assert.Equal("5.90 173.90", CStr(Ejecutar("SELECT importe_descuento || ' ' || importe_total FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
+    End Sub
+
     Private Shared Sub Aprobado(ped As Pedidos_BE)
         Dim BL As New TelviZo.BusinessLogic.Pedidos_BL
         Assert.True(BL.nuevo(ped))
