@@ -160,11 +160,12 @@ Public Class Documento_Transaccion_BL
                 "fecha_vencimiento, idpersona, tipo_persona, nombre, identidad, tipo_identidad_sunat, direccion, direccion_entrega, codigo_moneda, tipo_cambio, codigo_forpag, " &
                 "porcentaje_impuesto, importe_subtotal, importe_impuesto, importe_descuento, importe_inafecto, importe_total, porcentaje_descuento, codigo_estado, codigo_banco, cuenta_banco, " &
                 "idvendedor, documento_ref, idtransaccion_referencia, glosa, comentario, idvoucher, iddistribucion, idproyecto, numero_unico, flag_afecta_inventario, flag_consignacion, " &
-                "flag_pos, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria, autorizacion, numero_establecimiento, numero_punto_emision) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
+                "flag_pos, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria, autorizacion, numero_establecimiento, numero_punto_emision, fecha_entrega, flag_precio_imponible, importe_afecto, importe_transporte) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
                 "@doc, @Fecha_Documento, @Fecha_Vencimiento, @IdPersona, @Tipo_Persona, @Nombre, @RucCliente, @Tipo_Identidad_Sunat, @Direccion, @Direccion_Entrega, @Codigo_Moneda, " &
                 "@Tipo_Cambio, @Codigo_ForPag, @Porc_Impuesto, @Importe_SubTotal, @Importe_IGV, @Importe_Descuento, @Importe_Inafecto, @Importe_Total, @Porc_Descuento, @Codigo_Estado, " &
                 "@Codigo_Banco, @Cuenta_Banco, @IdVendedor, @Documento_Referencia, @IdTransaccion_Origen, @Glosa, @Comentario, @IdVoucher, @IdDistribucion, @IdProyecto, @Numero_Unico, " &
-                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria, @Autorizacion, @Numero_Establecimiento, @Numero_Punto_Emision)",
+                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria, @Autorizacion, @Numero_Establecimiento, @Numero_Punto_Emision, " &
+                "@Fecha_Entrega, @Flag_Precio_Imponible, @Importe_SubTotal, @Importe_transporte)",
                 Datos.DeBE(BE, "@doc", Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
             Lineas(l, BE, BEMovimientos)
             ' The series moves on to the number used, as the POS sale's does.
@@ -205,7 +206,8 @@ Public Class Documento_Transaccion_BL
                 "identidad = @RucCliente, direccion = @Direccion, direccion_entrega = @Direccion_Entrega, codigo_moneda = @Codigo_Moneda, tipo_cambio = @Tipo_Cambio, " &
                 "codigo_forpag = @Codigo_ForPag, porcentaje_impuesto = @Porc_Impuesto, importe_subtotal = @Importe_SubTotal, importe_impuesto = @Importe_IGV, " &
                 "importe_descuento = @Importe_Descuento, importe_inafecto = @Importe_Inafecto, importe_total = @Importe_Total, idvendedor = @IdVendedor, glosa = @Glosa, " &
-                "comentario = @Comentario, documento_ref = @Documento_Referencia, iddistribucion = @IdDistribucion, importe_percepcion = @importe_percepcion, idauditoria = @IdAuditoria " &
+                "comentario = @Comentario, documento_ref = @Documento_Referencia, iddistribucion = @IdDistribucion, importe_percepcion = @importe_percepcion, idauditoria = @IdAuditoria, " &
+                "fecha_entrega = @Fecha_Entrega, flag_precio_imponible = @Flag_Precio_Imponible, importe_afecto = @Importe_SubTotal, importe_transporte = @Importe_transporte " &
                 "WHERE idtransaccion = @IdTransaccion", Datos.DeBE(BE))
             Servir(l, BE.IdTransaccion, -1)
             l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)

@@ -300,33 +300,7 @@ Public Class PantallasOtrasTests
     Public Sub VentaDeEcuadorReabreEnSuAlmacenYSeImprime()
         Dim id = 0
         Try
-            Using t As New Timer With {.Interval = 200}
-                AddHandler t.Tick, Sub(s, e)
-                                       For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
-                                           f.Aceptar(True)
-                                       Next
-                                   End Sub
-                t.Start()
-                Using pantalla As New Tran_Documento_Venta_Ecuador_Edit
-                    pantalla.Id_Registro = 0
-                    pantalla.Show()
-                    Ctl(pantalla, "busDocumento").Codigo = "001"
-                    Ctl(pantalla, "cbReferencia").EditValue = CStr(Ejecutar("SELECT MIN(autorizacion) FROM sri_autorizacion WHERE codigo_documento = '001'"))
-                    Ctl(pantalla, "busCliente").Codigo = "15"
-                    Ctl(pantalla, "busAlmacen").Codigo = "1"
-                    Ctl(pantalla, "cboVendedor").Codigo = "1"
-                    Ctl(pantalla, "txtNumero").EditValue = 62
-                    Dim lineas = DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable)
-                    Dim linea = lineas.NewRow()
-                    linea("secuencia") = 1 : linea("tipo") = "PRODUCTO" : linea("codigo") = "1000100001" : linea("codigo_producto") = "1000100001"
-                    linea("descripcion") = "JEAN CLASICO AZUL 30" : linea("cuenta") = "" : linea("partida") = "" : linea("codigo_concepto") = 0 : linea("codigo_unimed") = "01"
-                    linea("flag_inafecto") = "N" : linea("cantidad") = 2 : linea("precio_unitario") = 50 : linea("porc_descuento") = 0 : linea("descuento") = 0
-                    linea("importe_subtotal") = 100 : linea("importe_impuesto") = 12 : linea("importe_total") = 112
-                    lineas.Rows.Add(linea)
-                    pantalla.Grabar()
-                    id = pantalla.Id_Registro
-                End Using
-            End Using
+            id = VentaDeEcuador(Nothing)
             Assert.True(id > 0)
             Using pantalla As New Tran_Documento_Venta_Ecuador_Edit
                 pantalla.Id_Registro = id
@@ -337,6 +311,53 @@ Public Class PantallasOtrasTests
                 Assert.Contains("1000100001  JEAN CLASICO AZUL 30", vista.Controls.OfType(Of TextBox).Single().Text)   ' the line's description (issue 73)
                 vista.Close()
             End Using
+        Finally
+            Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @i", "@i", id)
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @i", "@i", id)
+        End Try
+    End Sub
+
+    ''' <summary>Grabar Venta of an Ecuador sale of one line (2 x 50.00) on warehouse 1, with what Preparar sets on the screen; the sale's id.</summary>
+    Private Shared Function VentaDeEcuador(Preparar As Action(Of Form)) As Integer
+        Using pantalla As New Tran_Documento_Venta_Ecuador_Edit
+            pantalla.Id_Registro = 0
+            pantalla.Show()
+            Ctl(pantalla, "busDocumento").Codigo = "001"
+            Ctl(pantalla, "cbReferencia").EditValue = CStr(Ejecutar("SELECT MIN(autorizacion) FROM sri_autorizacion WHERE codigo_documento = '001'"))
+            Ctl(pantalla, "busCliente").Codigo = "15"
+            Ctl(pantalla, "busAlmacen").Codigo = "1"
+            Ctl(pantalla, "cboVendedor").Codigo = "1"
+            Ctl(pantalla, "txtNumero").EditValue = 62
+            Dim lineas = DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable)
+            Dim linea = lineas.NewRow()
+            linea("secuencia") = 1 : linea("tipo") = "PRODUCTO" : linea("codigo") = "1000100001" : linea("codigo_producto") = "1000100001"
+            linea("descripcion") = "JEAN CLASICO AZUL 30" : linea("cuenta") = "" : linea("partida") = "" : linea("codigo_concepto") = 0 : linea("codigo_unimed") = "01"
+            linea("flag_inafecto") = "N" : linea("cantidad") = 2 : linea("precio_unitario") = 50 : linea("porc_descuento") = 0 : linea("descuento") = 0
+            linea("importe_subtotal") = 100 : linea("importe_impuesto") = 12 : linea("importe_total") = 112
+            lineas.Rows.Add(linea)
+            If Preparar IsNot Nothing Then Preparar(pantalla)
+            Confirmando(AddressOf pantalla.Grabar)
+            Return pantalla.Id_Registro
+        End Using
+    End Function
+
+    ''' <summary>The Ecuador sale reopens as it was saved: "Precios incluyen IVA" ticked and its F. Entrega (cabecera_documento kept
+    ''' neither: the box came back grey and the date empty), and its taxed base is its importe_afecto (it stayed 0).</summary>
+    <Fact>
+    Public Sub VentaDeEcuadorReabreConSuIvaIncluidoYSuEntrega()
+        Dim id = 0
+        Try
+            id = VentaDeEcuador(Sub(p)
+                                    Ctl(p, "chIncluyeIGV").Checked = True
+                                    Ctl(p, "deFechaEntrega").EditValue = Today.AddDays(5)
+                                End Sub)
+            Using pantalla As New Tran_Documento_Venta_Ecuador_Edit
+                pantalla.Id_Registro = id
+                pantalla.Show()
+                Assert.True(Ctl(pantalla, "chIncluyeIGV").Checked)
+                Assert.Equal(Today.AddDays(5), CDate(Ctl(pantalla, "deFechaEntrega").EditValue))
+            End Using
+            Assert.Equal(89.29D, CDec(Ejecutar("SELECT importe_afecto FROM cabecera_documento WHERE idtransaccion = @i", "@i", id)))
         Finally
             Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @i", "@i", id)
             Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @i", "@i", id)
