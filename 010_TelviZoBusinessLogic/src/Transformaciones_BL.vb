@@ -28,10 +28,11 @@ Public Class Transformaciones_BL
         Return Lineas(IdTransformacion, "E", "S")
     End Function
 
-    ''' <summary>The transformations issued between the two dates (the list screen).</summary>
+    ''' <summary>The transformations issued between the two dates (the list screen). A transformation's state 06 is in process, as its edit
+    ''' screen reads it (the shared state 06 is PAGADO): it shows as EN PROCESO (04).</summary>
     Public Function traerTodos(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
         Return Datos.Tabla("SELECT t.idtransformacion, t.fecha_emision, a.almacen, t.obs, t.tipo_cambio, t.flag_aprobacion, e.estado, t.idkardex_salida, t.idkardex_entrada " &
-            "FROM transformacion t LEFT JOIN almacen a ON a.idalmacen = t.idalmacen LEFT JOIN estado e ON e.codigo_estado = t.codigo_estado " &
+            "FROM transformacion t LEFT JOIN almacen a ON a.idalmacen = t.idalmacen LEFT JOIN estado e ON e.codigo_estado = CASE t.codigo_estado WHEN '06' THEN '04' ELSE t.codigo_estado END " &
             "WHERE t.fecha_emision >= @ini AND t.fecha_emision < @fin ORDER BY t.fecha_emision, t.idtransformacion",
             "@ini", CDate(FechaIni).Date, "@fin", CDate(FechaFin).Date.AddDays(1))
     End Function

@@ -33,7 +33,7 @@ Public Class PantallasComercialPedidosTests
         det.ExtendedProperties("neto") = Ctl(pantalla, "txtImporteNeto").Text
         Ctl(pantalla, "cbFormaPago").EditValue = "001"
         pantalla.Grabar_Venta()
-        Terminado(Ctl(pantalla, "hiloDatos"))
+        Terminado(Ctl(pantalla, "BackgroundWorker1"))
         Return det
     End Function
 
@@ -92,6 +92,52 @@ Public Class PantallasComercialPedidosTests
             Ejecutar("DELETE FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
             Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
             Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+        End Try
+    End Sub
+
+    ''' <summary>After a save FacturarPedidos (64) shows the lines of the order its list then focuses and offers the guide's next number, so a
+    ''' second Nuevo invoices that order with its own line on its own guide (the invoiced order's lines stayed under the next order, and the
+    ''' guide number was left empty: Debe indicar Nro Serie.).</summary>
+    <Fact>
+    Public Sub FacturarPedidosTrasGrabarFacturaElPedidoEnfocadoConSusLineasYSuGuia()
+        Dim BL As New Pedidos_BL
+        ' Two web orders for a receipt, whose motive VENTA sells on a guide; b, the newer, is invoiced first.
+        Dim ped = {"1000100001", "1000100002"}.Select(Function(p)
+                                                          Dim BE As New Pedidos_BE With {.IDPERSONA = 1, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2,
+                                                              .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .CODIGO_DOCUMENTO_GENERAR = "003", .IMPORTE_TOTAL = 59, .Detalles = New List(Of Pedidos_BE.DetalleBE)(
+                                                              {New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = p, .CANTIDAD = 1, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 59}})}
+                                                          BL.nuevo(BE) : BL.envioAprobacion(BE.IDPEDIDO, "ADMIN") : BL.aprobarPedido(BE.IDPEDIDO, 0)
+                                                          Return BE.IDPEDIDO
+                                                      End Function).ToArray()
+        Try
+            Using pantalla As New FacturarPedidos
+                pantalla.Show()
+                Ctl(pantalla, "cbAlmacen").EditValue = "91"
+                Ctl(pantalla, "btnBuscar").PerformClick()
+                Terminado(Ctl(pantalla, "hiloDatos"))
+                Dim gv = Ctl(pantalla, "gvPrincipal")
+                gv.FocusedRowHandle = Enumerable.Range(0, gv.RowCount).First(Function(i) CInt(gv.GetRowCellValue(i, "idpedido")) = ped(1))
+                pantalla.verDetalle()
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                pantalla.Grabar_Venta()
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                Assert.Equal(ped(0), CInt(gv.GetFocusedRowCellValue("idpedido")))
+                Assert.Equal("1000100001", CStr(CType(Ctl(pantalla, "gcDetalle").DataSource, DataTable).Rows(0)("codigo_producto")))
+                Assert.Equal(CInt(Ejecutar("SELECT numero_actual + 1 FROM documento_serie WHERE codigo_documento = '005' AND numero_serie = @s", "@s", CInt(Ctl(pantalla, "cboSeriesAlmacen").EditValue))),
+                             CInt(Ctl(pantalla, "txtNumeroDocumentoAlmacen").EditValue))
+                pantalla.Grabar_Venta()
+            End Using
+            Assert.Equal("1000100001 1 005", Ejecutar("SELECT d.codigo_producto || ' ' || CAST(d.cantidad AS int) || ' ' || k.codigo_documento FROM detalle_documento d " &
+                                                      "JOIN kardex k ON k.idtransaccion = d.idtransaccion WHERE d.idpedido = @p", "@p", ped(0)))
+        Finally
+            For Each p In ped
+                Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p))", "@p", p)
+                Ejecutar("DELETE FROM kardex WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", p)
+                Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", p)
+                Ejecutar("DELETE FROM detalle_documento WHERE idpedido = @p", "@p", p)
+                Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", p)
+                Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", p)
+            Next
         End Try
     End Sub
 

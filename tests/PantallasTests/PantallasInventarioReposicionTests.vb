@@ -158,6 +158,24 @@ Public Class PantallasInventarioReposicionTests
             "JOIN transformacion t ON t.idkardex_entrada = d.idkardex WHERE t.idtransformacion = @t", "@t", id))))
     End Sub
 
+    ''' <summary>The list shows a saved transformation not yet approved (state 06) in process, as its edit screen reads it, not as the shared
+    ''' state 06's PAGADO.</summary>
+    <Fact>
+    Public Sub TransformacionGuardadaSeListaEnProceso()
+        Dim id = New Transformaciones_BL().nuevo(New TransformacionesBE With {.Idalmacen = 1, .Fecha_emision = Now, .Tipo_cambio = 3.75D, .Detalles = {
+            New TransformacionesBE.DetalleBE With {.Secuencia = 1, .Codigo_producto = "1000100001", .Entrada_salida = "S", .Cantidad = 1}}.ToList()})
+        Try
+            Using pantalla As New Transformaciones
+                pantalla.Show()
+                Dim fila = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("idtransformacion = " & id)(0)
+                Assert.Equal("EN PROCESO", CStr(fila("estado")))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM transformacion_detalle WHERE idtransformacion = @t", "@t", id)
+            Ejecutar("DELETE FROM transformacion WHERE idtransformacion = @t", "@t", id)
+        End Try
+    End Sub
+
     ''' <summary>Nuevo Salida on a type 1 transfer (Transferencias, TransferenciasTiendas) and on a type 2 one (DevolucionCD) writes its exit with the
     ''' warehouse transfer's exit movement.</summary>
     <Fact>

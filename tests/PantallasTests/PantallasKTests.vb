@@ -143,7 +143,7 @@ Public Class PantallasKTests
                 Ctl(pantalla, "cbFormaPago").EditValue = "001"
                 Dim guia = CInt(Ctl(pantalla, "txtNumeroDocumentoAlmacen").EditValue)
                 pantalla.Grabar_Venta()
-                Terminado(Ctl(pantalla, "hiloDatos"))
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
                 idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
                 Assert.NotNull(idt)
                 Assert.Equal(177D, CDec(Ejecutar("SELECT importe_total FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt)))
@@ -202,7 +202,7 @@ Public Class PantallasKTests
                 Ctl(pantalla, "cboMotivo").EditValue = codigo
                 Assert.False(Ctl(pantalla, "cbMovimiento").Enabled)
                 pantalla.Grabar_Venta()
-                Terminado(Ctl(pantalla, "hiloDatos"))
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
                 idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
                 Assert.Equal("003", Ejecutar("SELECT codigo_documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt))
             End Using
