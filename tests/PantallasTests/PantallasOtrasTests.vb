@@ -232,10 +232,11 @@ Public Class PantallasOtrasTests
                 Facturado(pantalla)
             Next
             Terminado(Ctl(pantalla, "hiloDatos"))
-            ' The next document is offered the invoice's and the guide's next numbers (it kept the invoice's used one and cleared the guide's).
-            Dim usados = CStr(Ejecutar("SELECT c.numero_documento || ' ' || k.numero_documento FROM cabecera_documento c JOIN kardex k ON k.idtransaccion = c.idtransaccion " &
-                                       "WHERE c.idtransaccion = (SELECT MAX(idtransaccion) FROM detalle_documento WHERE idpedido = @p)", "@p", ped.IDPEDIDO)).Split(" "c)
-            Assert.Equal({CInt(usados(0)) + 1, CInt(usados(1)) + 1}, {CInt(Ctl(pantalla, "txtNumero").EditValue), CInt(Val(Ctl(pantalla, "txtNumeroDocumentoAlmacen").EditValue))})
+            ' The next document is offered the invoice's next number and the next number of the guide series it shows (the series of the warehouse of
+            ' the order the list then focuses): it kept the invoice's used one and cleared the guide's.
+            Dim usado = CInt(Ejecutar("SELECT MAX(numero_documento) FROM cabecera_documento WHERE idtransaccion = (SELECT MAX(idtransaccion) FROM detalle_documento WHERE idpedido = @p)", "@p", ped.IDPEDIDO))
+            Dim guia = CInt(Ejecutar("SELECT numero_actual + 1 FROM documento_serie WHERE codigo_documento = '005' AND numero_serie = @s", "@s", CInt(Ctl(pantalla, "cboSeriesAlmacen").EditValue)))
+            Assert.Equal({usado + 1, guia}, {CInt(Ctl(pantalla, "txtNumero").EditValue), CInt(Val(Ctl(pantalla, "txtNumeroDocumentoAlmacen").EditValue))})
         End Using
         Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
         Assert.Equal(1599.05D, CDec(Ejecutar("SELECT SUM(importe_total) FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))

@@ -489,6 +489,8 @@ Public Class PantallasPuntoVentaTests
 
     ''' <summary>Quick sales saved from one VentaRapidaRetail (Grabar_Documento_Venta, as Cobrar saves them), each with its reference; gives their idtransaccion.</summary>
     Private Function VentasRapidas(documento As String, ParamArray referencias() As String) As Integer()
+        ' The register's warehouse as the program starts with it: a sale line dialog opened by an earlier test (Tran_Documento_Venta_No_Registrado) sets idalmacen to its own.
+        ConfigurationManager.AppSettings.Set("idalmacen", "1")
         Using principal As New Principal
             principal.Show()
             Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
