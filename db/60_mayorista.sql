@@ -72,7 +72,10 @@ ALTER TABLE mb_demo.cabecera_documento ADD COLUMN IF NOT EXISTS codigo_forpag va
     ADD COLUMN IF NOT EXISTS flag_detraccion varchar(1) DEFAULT 'N', ADD COLUMN IF NOT EXISTS flag_autodetraccion varchar(1) DEFAULT 'N',
     ADD COLUMN IF NOT EXISTS importe_detraccion numeric(18,2) DEFAULT 0, ADD COLUMN IF NOT EXISTS flag_fondo_garantia varchar(1) DEFAULT 'N',
     ADD COLUMN IF NOT EXISTS importe_fondo_garantia numeric(18,2) DEFAULT 0,
-    ADD COLUMN IF NOT EXISTS fecha_entrega timestamp, ADD COLUMN IF NOT EXISTS flag_precio_imponible varchar(1), ADD COLUMN IF NOT EXISTS importe_transporte numeric(18,2) DEFAULT 0;
+    ADD COLUMN IF NOT EXISTS fecha_entrega timestamp, ADD COLUMN IF NOT EXISTS flag_precio_imponible varchar(1), ADD COLUMN IF NOT EXISTS importe_transporte numeric(18,2) DEFAULT 0,
+    ADD COLUMN IF NOT EXISTS flagventainafecta varchar(1), ADD COLUMN IF NOT EXISTS flagtransferenciagratuita varchar(1), ADD COLUMN IF NOT EXISTS codigo_motivo varchar(5),
+    ADD COLUMN IF NOT EXISTS idmovimiento int DEFAULT 0, ADD COLUMN IF NOT EXISTS modo_impresion int DEFAULT 0, ADD COLUMN IF NOT EXISTS flag_igv_diferido varchar(1),
+    ADD COLUMN IF NOT EXISTS porc_percepcion numeric(18,2) DEFAULT 0;
 ALTER TABLE mb_demo.detalle_documento ADD COLUMN IF NOT EXISTS idpedido int DEFAULT 0;
 CREATE TABLE IF NOT EXISTS mb_demo.movimiento_documento (
     idtransaccion int NOT NULL, movimiento int NOT NULL, fecha timestamp, fecha_cobranza timestamp, codigo_forma_pagoventa varchar(3), codigo_moneda varchar(2),

@@ -433,6 +433,8 @@ Partial Class Tran_Documento_Venta_Edit
         Me.rgImpresion.Location = New System.Drawing.Point(618, 124)
         Me.rgImpresion.Name = "rgImpresion"
         Me.rgImpresion.Size = New System.Drawing.Size(150, 22)
+        Me.rgImpresion.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Normal"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Detallado")})
+        Me.rgImpresion.EditValue = 1
         Me.txtPorcPercepcion.Location = New System.Drawing.Point(873, 124)
         Me.txtPorcPercepcion.Name = "txtPorcPercepcion"
         Me.txtPorcPercepcion.Size = New System.Drawing.Size(150, 22)

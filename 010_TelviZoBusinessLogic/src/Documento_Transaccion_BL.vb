@@ -91,7 +91,7 @@ Public Class Documento_Transaccion_BL
                            "AND lc.idplancontable = (SELECT MAX(pc.idplancontable) FROM plan_contable pc WHERE pc.anio = EXTRACT(YEAR FROM h.fecha_documento))) AS cuenta_vta, " &
                            "CAST('' AS varchar(20)) AS cuenta, a.codigo_producto AS codigo, COALESCE(a.producto, p.producto) AS descripcion, CAST('PRODUCTO' AS varchar(20)) AS tipo, " &
                            "CAST('' AS varchar(20)) AS partida, 0 AS codigo_concepto, CAST('' AS varchar(20)) AS mensualidad, 0 AS anio_afiliado, 0 AS mes_afiliado, CAST('' AS varchar(20)) AS placa_afiliado, (SELECT h.idalmacen FROM cabecera_documento h WHERE h.idtransaccion = a.idtransaccion) AS idalmacen, " &
-                           "um.unidad_medida, CAST('' AS varchar(200)) AS glosa, p.codigo_padre, CAST(NULL AS varchar(200)) AS producto2, a.codigo_unimed_sunat, 'N' AS flag_titulo, 'N' AS flag_promocion, 0 AS precio_titulo, CAST(NULL AS varchar(20)) AS numero_guia, 0 AS idkardex " &
+                           "um.unidad_medida, CAST('' AS varchar(200)) AS glosa, p.codigo_padre, p.producto_padre, p.color, p.color AS codigo_color, p.talla, CAST(NULL AS varchar(200)) AS producto2, a.codigo_unimed_sunat, 'N' AS flag_titulo, 'N' AS flag_promocion, 0 AS precio_titulo, CAST(NULL AS varchar(20)) AS numero_guia, 0 AS idkardex " &
                            "FROM detalle_documento a " &
                            "LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto LEFT JOIN unidad_medida um ON um.codigo_unimed = p.codigo_unimed LEFT JOIN cabecera_documento r ON r.idtransaccion = a.idtransaccion_percepcion WHERE a.idtransaccion = @id ORDER BY a.secuencia",
                            "@id", CInt(Val(If(IdTransaccion, 0))))
@@ -160,12 +160,14 @@ Public Class Documento_Transaccion_BL
                 "fecha_vencimiento, idpersona, tipo_persona, nombre, identidad, tipo_identidad_sunat, direccion, direccion_entrega, codigo_moneda, tipo_cambio, codigo_forpag, " &
                 "porcentaje_impuesto, importe_subtotal, importe_impuesto, importe_descuento, importe_inafecto, importe_total, porcentaje_descuento, codigo_estado, codigo_banco, cuenta_banco, " &
                 "idvendedor, documento_ref, idtransaccion_referencia, glosa, comentario, idvoucher, iddistribucion, idproyecto, numero_unico, flag_afecta_inventario, flag_consignacion, " &
-                "flag_pos, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria, autorizacion, numero_establecimiento, numero_punto_emision, fecha_entrega, flag_precio_imponible, importe_afecto, importe_transporte) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
+                "flag_pos, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria, autorizacion, numero_establecimiento, numero_punto_emision, fecha_entrega, flag_precio_imponible, importe_afecto, importe_transporte, " &
+                "flagventainafecta, flagtransferenciagratuita, codigo_motivo, idmovimiento, modo_impresion, referencia, flag_igv_diferido, porc_percepcion, idpromocion, idcanal) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
                 "@doc, @Fecha_Documento, @Fecha_Vencimiento, @IdPersona, @Tipo_Persona, @Nombre, @RucCliente, @Tipo_Identidad_Sunat, @Direccion, @Direccion_Entrega, @Codigo_Moneda, " &
                 "@Tipo_Cambio, @Codigo_ForPag, @Porc_Impuesto, @Importe_SubTotal, @Importe_IGV, @Importe_Descuento, @Importe_Inafecto, @Importe_Total, @Porc_Descuento, @Codigo_Estado, " &
                 "@Codigo_Banco, @Cuenta_Banco, @IdVendedor, @Documento_Referencia, @IdTransaccion_Origen, @Glosa, @Comentario, @IdVoucher, @IdDistribucion, @IdProyecto, @Numero_Unico, " &
                 "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria, @Autorizacion, @Numero_Establecimiento, @Numero_Punto_Emision, " &
-                "@Fecha_Entrega, @Flag_Precio_Imponible, @Importe_SubTotal, @Importe_transporte)",
+                "@Fecha_Entrega, @Flag_Precio_Imponible, @Importe_SubTotal, @Importe_transporte, @FlagVentaInafecta, @FlagTransferenciaGratuita, @Codigo_motivo, @Idmovimiento, @modo_impresion, " &
+                "@Referencia, @Flag_IGV_Diferido, @porc_percepcion, @idpromocion, @idcanal)",
                 Datos.DeBE(BE, "@doc", Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
             Lineas(l, BE, BEMovimientos)
             ' The series moves on to the number used, as the POS sale's does.
@@ -207,7 +209,9 @@ Public Class Documento_Transaccion_BL
                 "codigo_forpag = @Codigo_ForPag, porcentaje_impuesto = @Porc_Impuesto, importe_subtotal = @Importe_SubTotal, importe_impuesto = @Importe_IGV, " &
                 "importe_descuento = @Importe_Descuento, importe_inafecto = @Importe_Inafecto, importe_total = @Importe_Total, idvendedor = @IdVendedor, glosa = @Glosa, " &
                 "comentario = @Comentario, documento_ref = @Documento_Referencia, iddistribucion = @IdDistribucion, importe_percepcion = @importe_percepcion, idauditoria = @IdAuditoria, " &
-                "fecha_entrega = @Fecha_Entrega, flag_precio_imponible = @Flag_Precio_Imponible, importe_afecto = @Importe_SubTotal, importe_transporte = @Importe_transporte " &
+                "fecha_entrega = @Fecha_Entrega, flag_precio_imponible = @Flag_Precio_Imponible, importe_afecto = @Importe_SubTotal, importe_transporte = @Importe_transporte, " &
+                "flagventainafecta = @FlagVentaInafecta, flagtransferenciagratuita = @FlagTransferenciaGratuita, codigo_motivo = @Codigo_motivo, idmovimiento = @Idmovimiento, " &
+                "modo_impresion = @modo_impresion, referencia = @Referencia, flag_igv_diferido = @Flag_IGV_Diferido, porc_percepcion = @porc_percepcion, idpromocion = @idpromocion " &
                 "WHERE idtransaccion = @IdTransaccion", Datos.DeBE(BE))
             Servir(l, BE.IdTransaccion, -1)
             l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)

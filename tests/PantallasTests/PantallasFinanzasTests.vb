@@ -431,4 +431,21 @@ Public Class PantallasFinanzasTests
         Assert.Equal(1D, CDec(cantidad))
     End Sub
 
+    ''' <summary>Reg. Doc. Ventas: a saved sale reopens in the print mode and with the O/C it was saved with (cabecera_documento kept
+    ''' neither: it came back in no mode, and Imprimir previewed no lines), and Imprimir previews its line.</summary>
+    <Fact>
+    Public Sub VentaGuardadaReabreEnSuModoDeImpresionYSeImprime()
+        Dim doc = VentaAlCredito(30D)
+        doc.modo_impresion = 2 : doc.Referencia = "OC-77"
+        Documento_Transaccion_BL.Actualiza(doc)
+        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = doc.IdTransaccion, .Codigo_documento = "001", .Flag_consignacion = "N"}
+            F.Show()
+            Assert.Equal({"2", "OC-77"}, {CStr(Ctl(F, "rgImpresion").EditValue), CStr(Ctl(F, "txtOC").EditValue)})
+            F.Imprimir()
+            Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(v) v.Text = "Documento de venta")
+            Assert.Contains("JEAN CLASICO", vista.Controls.OfType(Of TextBox).Single().Text)
+            vista.Close()
+        End Using
+    End Sub
+
 End Class

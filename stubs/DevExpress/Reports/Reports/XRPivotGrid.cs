@@ -75,7 +75,8 @@ namespace DevExpress.XtraReports.UI
 
         static string Cell(List<object> values, XRPivotGridField f)
         {
-            var present = values.Where(v => v != null && v != DBNull.Value).ToList();
+            // a blank text (as a sale's size header row gives its amounts) holds no value, as a null
+            var present = values.Where(v => v != null && v != DBNull.Value && !(v is string t && t.Trim().Length == 0)).ToList();
             if (!f.IsSum && f.SummaryType == PivotSummaryType.Count) return present.Count.ToString(CultureInfo.CurrentCulture);
             if (present.Count == 0) return "";
             var numbers = present.Select(v => Convert.ToDecimal(v, CultureInfo.CurrentCulture)).ToList();
