@@ -3,11 +3,13 @@
 Public Class Pedidos_BL
 
     ' The invoicing screens (64, 66) take importe_descuento as the order's global discount with IGV (descuento_importe is without it,
-    ' as PedidosEdit takes it off the net); the order's own importe_descuento stays on the order (traerPedidoPorId).
+    ' as PedidosEdit takes it off the net), less what the order's invoices not annulled already took, so an order invoiced in parts
+    ' has it taken once; the order's own importe_descuento stays on the order (traerPedidoPorId).
     Friend Const Cabecera As String = "SELECT a.idpedido, a.numero_pedido, a.numero_serie, a.codigo_documento, " &
         "COALESCE(d.abreviado, 'PED') || '-' || CAST(a.numero_serie AS varchar(5)) || '-' || CAST(a.numero_pedido AS varchar(10)) AS documento, a.fecha, a.fecha_vencimiento, " &
         "a.idpersona, p.persona, p.numero_identidad AS NUMERO_IDENTIDAD, a.idalmacen, al.almacen, a.codigo_moneda, m.moneda, a.codigo_forpag, f.forma_pago, a.idvendedor, " &
-        "v.vendedor, z.zona, a.idlocal, l.agencia AS local, a.importe_neto, ROUND(a.descuento_importe * (1 + a.porcentaje_impuesto / 100), 2) AS importe_descuento, a.importe_impuesto, a.importe_total, a.descuento_importe, a.importe_flete, " &
+        "v.vendedor, z.zona, a.idlocal, l.agencia AS local, a.importe_neto, GREATEST(ROUND(a.descuento_importe * (1 + a.porcentaje_impuesto / 100), 2) - " &
+        "COALESCE((SELECT SUM(cd.importe_descuento) FROM cabecera_documento cd WHERE cd.idpedido = a.idpedido AND cd.codigo_estado <> '05'), 0), 0) AS importe_descuento, a.importe_impuesto, a.importe_total, a.descuento_importe, a.importe_flete, " &
         "CASE WHEN a.codigo_moneda = '02' THEN 0 ELSE a.importe_total END AS importe_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE 0 END AS importe_dolares, " &
         "a.porcentaje_impuesto AS igv, COALESCE(a.comentario, '') AS comentario, a.direccion_entrega, a.orden_cliente, a.codigo_estado, e.estado, a.flag_aprobado, a.fecha_aprobacion, a.usuario_aprobador, " &
         "a.idecommerce AS IDECOMMERCE, a.idorder AS IDORDER, a.idpedido_tipo AS IDPEDIDO_TIPO, t.descripcion AS tipo, a.idinterface_pedido AS IDINTERFACE_PEDIDO, a.idusuario, " &

@@ -268,7 +268,7 @@ Public Class PantallasOtrasTests
     End Sub
 
     ''' <summary>GeneraDocMasivos (66) invoices an order's global discount (PedidosEdit keeps it in DESCUENTO_IMPORTE, net, and takes it
-    ''' with IGV off the order's total): the invoice carries it with IGV and comes to the order's total.</summary>
+    ''' with IGV off the order's total): the invoices carry it with IGV once, invoiced in two parts too, and come to the order's total.</summary>
     <Fact>
     Public Sub GeneraDocMasivosFacturaElDescuentoGlobalDelPedido()
         Dim ped As New Pedidos_BE With {.IDPERSONA = 3, .IDALMACEN = 1, .IDSUCURSAL = 1, .IDPEDIDO_TIPO = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .FLAG_PRECIO_IMPONIBLE = "N",
@@ -277,10 +277,13 @@ Public Class PantallasOtrasTests
         Aprobado(ped)
         Using pantalla As New GeneraDocMasivos
             pantalla.Show()
-            Elegido(pantalla, ped)
-            Facturado(pantalla)
+            For Each parte In {1, 2}
+                Elegido(pantalla, ped)
+                Ctl(pantalla, "gvDetalle").SetRowCellValue(0, "atender_ahora", 1D)
+                Facturado(pantalla)
+            Next
         End Using
-        Assert.Equal("5.90 173.90", CStr(Ejecutar("SELECT importe_descuento || ' ' || importe_total FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
+        Assert.Equal("5.90 173.90", CStr(Ejecutar("SELECT SUM(importe_descuento) || ' ' || SUM(importe_total) FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
     End Sub
 
     Private Shared Sub Aprobado(ped As Pedidos_BE)
