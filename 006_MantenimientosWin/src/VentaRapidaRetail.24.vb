@@ -366,6 +366,7 @@ Partial Public Class VentaRapidaRetail
             Aux_Direccion = ""
             Aux_Identidad = ""
             Aux_Tipo_Identidad = ""
+            Aux_Tipo_Identidad_SUNAT = ""
             Vend_Desc = ""
             Documento_Manual = ""
             If ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then

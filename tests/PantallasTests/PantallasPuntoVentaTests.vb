@@ -551,6 +551,8 @@ Public Class PantallasPuntoVentaTests
             pantalla.Grabar_Documento_Venta(False)
         End Using
         Assert.Equal("CLIENTES VARIOS", Ejecutar("SELECT p.persona FROM cabecera_documento c JOIN persona p ON p.idpersona = c.idpersona WHERE c.referencia = @r", "@r", referencia))
+        ' nor with the factura customer's RUC identity type (6), which its XML gave the walk-in customer
+        Assert.NotEqual("6", CStr(Ejecutar("SELECT COALESCE(tipo_identidad_sunat, '') FROM cabecera_documento WHERE referencia = @r", "@r", referencia)))
     End Sub
 
     ''' <summary>A currency exchange at the register (CambioDineroEdit new, as the closing and the menu open it): soles out, dollars in at the

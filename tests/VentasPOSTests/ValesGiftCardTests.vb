@@ -34,6 +34,8 @@ Public Class ValesGiftCardTests
         Assert.Equal({1}, BL.traerMarcasPorID(BE.idvaleauto).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("codigo_marca"))))
         Assert.Equal({1}, BL.traerCategoriasPorID(BE.idvaleauto).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idcategoria"))))
         Assert.Empty(BL.traerTemporadasPorID(BE.idvaleauto).Rows)
+        ' The rules in force carry the restrictions that the quick sale's and 95's tickets print under the vouchers a sale earned.
+        Assert.Equal("", CStr(BL.ValesAutomaticosVigentes(1).Select("idvaleauto = " & BE.idvaleauto)(0)("restricciones")))
     End Sub
 
     <Fact>
