@@ -79,15 +79,20 @@ Public Class DocumentoVentaTests
         Next
     End Sub
 
-    ''' <summary>The sales list that 91 and 95 open from (kind 9503, as Principal.Elegir reads it) offers point-of-sale sales, not a wholesale invoice.</summary>
+    ''' <summary>The sales list that 91 and 95 open from (kind 9503, as Principal.Elegir reads it) offers point-of-sale sales, not a wholesale invoice nor a credit note.</summary>
     <Fact>
     Public Sub Lista_de_ventas_del_punto_de_venta_no_ofrece_documentos_mayoristas()
         Dim factura = Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 3,
             .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 118})
         Dim vendida = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
+        ' nor the ticket notes (07) of a store without electronic invoicing
+        Dim nota = Venta.Nueva(-59, Today, "0001")
+        nota.Codigo_Documento = "07" : nota.Flag_notacredito = "S"
+        Dim devuelta = DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
         Dim lista = Busqueda_Nuevo_BL.Listar("", "", 9503, False, True)
         Assert.Single(lista.Select("idtransaccion = " & vendida))
         Assert.Empty(lista.Select("idtransaccion = " & factura))
+        Assert.Empty(lista.Select("idtransaccion = " & devuelta))
     End Sub
 
     <Fact>
