@@ -384,8 +384,8 @@ Public Class PantallasPuntoVentaTests
         BE.Detalles.Add(New Documento_Caja_BE.DetalleBE With {.Secuencia = 2, .Codigo_Producto = "1000100002", .Cantidad = 1, .Precio_Unitario = 59, .Importe_Total = 59,
             .Importe_Impuesto = 9, .Importe_SubTotal = 50, .flag_inafecto = "N"})
         Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
-        Dim nota = Venta.Nueva(-59, Today, "0001")
-        nota.Codigo_Documento = "07" : nota.Flag_notacredito = "S" : nota.Idtransaccion_referencia = id
+        Dim nota = Venta.Nota(-59, "07")
+        nota.Idtransaccion_referencia = id
         nota.Documento_Ref = TelviZo.BusinessLogic.DocumentoVenta_BL.ObtenerCabecera(id, "").Documento
         Dim idNota = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
         Dim antes = Errores()

@@ -28,8 +28,8 @@ Public Class DocumentoVentaTests
     <Fact>
     Public Sub Nota_de_credito_del_punto_de_venta_se_lista_en_el_registro()
         Dim vendida = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
-        Dim nota = Venta.Nueva(-59, Today, "0001")
-        nota.Codigo_Documento = "07" : nota.Flag_notacredito = "S" : nota.Idtransaccion_referencia = vendida
+        Dim nota = Venta.Nota(-59, "07")
+        nota.Idtransaccion_referencia = vendida
         Dim id = DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
         Assert.Equal(1, Documento_Transaccion_BL.traerTiposNC(Today, Today, "1=1").Select("idtransaccion=" & id).Length)
     End Sub
@@ -73,8 +73,8 @@ Public Class DocumentoVentaTests
         For Each doc In {"03", "01"}
             Dim vendida = Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59))
             vendida.Codigo_Documento = doc
-            Dim nota = Venta.Nueva(-59, Today, "0001")
-            nota.Codigo_Documento = "069" : nota.Flag_notacredito = "S" : nota.Idtransaccion_referencia = DocumentoVenta_BL.NuevoComercial(vendida, Nothing, Nothing)
+            Dim nota = Venta.Nota(-59, "069")
+            nota.Idtransaccion_referencia = DocumentoVenta_BL.NuevoComercial(vendida, Nothing, Nothing)
             Assert.StartsWith(If(doc = "03", "B", "F"), DocumentoVenta_BL.ObtenerCabecera(DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing), "").Documento)
         Next
     End Sub
@@ -86,9 +86,7 @@ Public Class DocumentoVentaTests
             .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 118})
         Dim vendida = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
         ' nor the ticket notes (07) of a store without electronic invoicing
-        Dim nota = Venta.Nueva(-59, Today, "0001")
-        nota.Codigo_Documento = "07" : nota.Flag_notacredito = "S"
-        Dim devuelta = DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
+        Dim devuelta = DocumentoVenta_BL.NuevoComercial(Venta.Nota(-59, "07"), Nothing, Nothing)
         Dim lista = Busqueda_Nuevo_BL.Listar("", "", 9503, False, True)
         Assert.Single(lista.Select("idtransaccion = " & vendida))
         Assert.Empty(lista.Select("idtransaccion = " & factura))

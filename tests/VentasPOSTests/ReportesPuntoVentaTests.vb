@@ -45,9 +45,7 @@ Public Class ReportesPuntoVentaTests
         Dim vendidos = Function() CDec(If(ConsultasVentasCaja_BL.ProductosVendidosResumen(0, Today, Today, "00", "23").Compute("SUM(cantidad)", "codigo_producto = '" & Venta.Producto & "'"), 0))
         Dim antes = vendidos()
         DocumentoVenta_BL.NuevoComercial(Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10)), Nothing, Nothing)
-        Dim nota = Venta.Nueva(-10, Today, "0001")
-        nota.Flag_notacredito = "S"
-        DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
+        DocumentoVenta_BL.NuevoComercial(Venta.Nota(-10, "03"), Nothing, Nothing)
         Assert.Equal(antes, vendidos())
     End Sub
 

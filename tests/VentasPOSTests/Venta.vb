@@ -17,6 +17,13 @@ Module Venta
         Return BE
     End Function
 
+    ''' <summary>A credit note of the document code for the amount (negative), with no payment.</summary>
+    Public Function Nota(ByVal Total As Decimal, ByVal Codigo As String) As DocumentoVenta_BE
+        Dim BE = Nueva(Total, Today, "0001")
+        BE.Codigo_Documento = Codigo : BE.Flag_notacredito = "S"
+        Return BE
+    End Function
+
     ''' <summary>A payment in soles ("01") or dollars ("02") at 3.75, as Grabar_Movimiento fills it.</summary>
     Public Function Pago(ByVal Forma As String, ByVal Moneda As String, ByVal Importe As Decimal) As DocumentoVenta_BE.MovimientoBE
         Dim m As New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = Forma, .Codigo_Moneda = Moneda, .Tipo_Cambio = 3.75D, .Flag_NC_Otro_Pos = "N"}
