@@ -10,10 +10,11 @@ Public Class Usuario_BL
         Return Datos.Tabla("SELECT a.codigo_usuario, a.nombre, a.cargo, a.email, CAST(a.codigo_estado AS int) AS codigo_estado FROM usuario a WHERE a.codigo_estado = '01'" & Datos.Filtro(Filtro) & " ORDER BY a.nombre")
     End Function
 
-    ''' <summary>Every user for Usuarios (Man_Usuario), inactive ones too, a row per group it belongs to (grupo), with idauditoria and
-    ''' codigo_estado as the number (1 active, 2 inactive) its Activo check and row colours take.</summary>
+    ''' <summary>Every user for Usuarios (Man_Usuario), inactive ones too, a row per group it belongs to (idgrupo, 0 for none, which its
+    ''' Editar and Eliminar open, and grupo), with idauditoria and codigo_estado as the number (1 active, 2 inactive) its Activo check and
+    ''' row colours take.</summary>
     Public Shared Function Listar_Todos() As DataTable
-        Return Datos.Tabla("SELECT a.codigo_usuario, a.nombre, a.cargo, a.email, g.grupo, a.idauditoria, CAST(a.codigo_estado AS int) AS codigo_estado FROM usuario a " &
+        Return Datos.Tabla("SELECT a.codigo_usuario, a.nombre, a.cargo, a.email, COALESCE(b.idgrupo, 0) AS idgrupo, g.grupo, a.idauditoria, CAST(a.codigo_estado AS int) AS codigo_estado FROM usuario a " &
                            "LEFT JOIN erp_grupo_usuario b ON b.codigo_usuario = a.codigo_usuario LEFT JOIN erp_grupo g ON g.idgrupo = b.idgrupo ORDER BY a.nombre, a.codigo_usuario, g.grupo")
     End Function
 

@@ -351,6 +351,27 @@ Public Class ComercialTests
         End Try
     End Sub
 
+    ''' <summary>Usuarios' Editar opens the group of the focused row (VENTAS, 2): the list gave no idgrupo, so it said no row was chosen (issue 77 item 2).</summary>
+    <Fact>
+    Public Sub UsuariosEditarAbreElGrupoDeLaFila()
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Dim abierto = 0
+        Using pantalla As New Man_Usuario, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of Man_Erp_Grupo_Edit).ToList()
+                                       abierto = f.Id_Registro
+                                       f.Close()
+                                   Next
+                               End Sub
+            pantalla.Show()
+            Dim vista = Ctl(pantalla, "GridView2")
+            vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CStr(vista.GetRowCellValue(i, "codigo_usuario")) = "VENTAS")
+            t.Start()
+            pantalla.Editar()
+        End Using
+        Assert.Equal(2, abierto)
+    End Sub
+
     ''' <summary>Grupos' Activo check (ValueChecked 1, ValueUnchecked 2) is unticked for an inactive group: the list gave codigo_estado as the text '02'.</summary>
     <Fact>
     Public Sub GruposDesmarcaActivoAlGrupoInactivo()

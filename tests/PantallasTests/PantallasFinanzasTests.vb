@@ -448,4 +448,21 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Reg. Doc. Ventas: Imprimir in Detallado previews the line of a product without parent, colour or size (2000100001) too: its lines
+    ''' gave them as NULL, which the grouping compares as text (issue 76 item 1).</summary>
+    <Fact>
+    Public Sub VentaDetalladaImprimeElProductoSinPadre()
+        Dim doc = VentaAlCredito(30D)
+        doc.modo_impresion = 2
+        doc.Detalles.Add(New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "2000100001", .Cantidad = 1, .Precio_Unitario = 149D, .Importe_Total = 149D})
+        Documento_Transaccion_BL.Actualiza(doc)
+        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = doc.IdTransaccion, .Codigo_documento = "001", .Flag_consignacion = "N"}
+            F.Show()
+            F.Imprimir()
+            Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(v) v.Text = "Documento de venta")
+            Assert.Contains("2000100001  ZAPATILLA URBANA", vista.Controls.OfType(Of TextBox).Single().Text)
+            vista.Close()
+        End Using
+    End Sub
+
 End Class
