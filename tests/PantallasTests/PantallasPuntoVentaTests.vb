@@ -349,6 +349,45 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>Two walk-in sales in a row on one quick-sale screen, each with a product scanned twice, charged (Cobrar, a Ticket Boleta paid in
+    ''' cash): each sale leaves the screen cleared for the next. Limpiar shows the global discounts' look-up at "0" after the screen has cleared
+    ''' the table bound to it, which the look-up read as its rows were when bound.</summary>
+    <Fact>
+    Public Sub Venta_rapida_queda_limpia_tras_dos_ventas_seguidas()
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Dim antes = Errores()
+            Dim pagado = False
+            Dim pagar As EventHandler = Sub(s, e)
+                                            For Each f In Application.OpenForms.OfType(Of Encuesta)().ToList()
+                                                f.Close()
+                                            Next
+                                            Dim documento = Application.OpenForms.OfType(Of FacturaBoletaDocManual)().FirstOrDefault(Function(f) f.Visible)
+                                            If documento IsNot Nothing Then documento.Aceptar("068") : Return
+                                            Dim pago = Application.OpenForms.OfType(Of VentaRapidaRetailFormaPago)().FirstOrDefault(Function(f) f.Visible)
+                                            If pago Is Nothing OrElse pagado Then Return
+                                            pagado = True
+                                            pago.EfectivoSoles_Actualizar(pago.S_Total)
+                                            pago.Validar_Panel_Cobranza()
+                                            pago.Imprimir()
+                                        End Sub
+            For vez = 1 To 2
+                For Each codigo In {"2000100001", "1000100002", "1000100002"}
+                    Ctl(pantalla, "busGeneral").Codigo = codigo
+                Next
+                Ctl(pantalla, "btnVendedor").Checked = True
+                Ctl(pantalla, "busGeneral").Codigo = "1"
+                pagado = False
+                AddHandler Application.Idle, pagar
+                pantalla.Cobrar()
+                RemoveHandler Application.Idle, pagar
+                Assert.Empty(Errores().Except(antes))
+                Assert.Equal(0, CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Count)
+            Next
+        End Using
+    End Sub
+
     ''' <summary>The quick sale costs a line at the product's unit cost (the finder's costo_unitario, the average of its entries; it gave the
     ''' newest kardex line's costo_movimiento, a line's total).</summary>
     <Fact>

@@ -275,6 +275,8 @@ namespace DevExpress.XtraEditors
 
         protected override void ShowValue(object value)
         {
+            // the data source's rows as they are now: the screen may have cleared or filled it since they were read
+            if (!Properties.GetRows().Cast<object>().SequenceEqual(rows)) { LoadRows(); return; }
             int idx = IndexOfValue(value);
             if (idx < 0 && value != null && !(value is DBNull)) { LoadRows(); return; }
             if (Combo.SelectedIndex != idx) Combo.SelectedIndex = idx;
