@@ -30,6 +30,12 @@ Public Class DocumentoVentaAsincrono_BE
         End Get
     End Property
     Public Property Importe_Total As Decimal
+    ''' <summary>Lo cobrado (importe_acuenta): la venta de tienda llega cobrada en su caja, como la venta rapida: su total.</summary>
+    Public ReadOnly Property Importe_ACuenta As Decimal
+        Get
+            Return Importe_Total
+        End Get
+    End Property
     Public Property Codigo_Estado As String
     Public Property Glosa As String
     Public Property Usuario_Creacion As String

@@ -45,6 +45,14 @@ Public Class DocumentoVentaTests
         Assert.Equal(0, Documento_Transaccion_BL.Listar_Todos_Cabecera(Today, Today, filtro).Rows.Count)
     End Sub
 
+    ''' <summary>A store sale from the queue (402), paid at the store's register, is listed there as paid too, as a quick sale is.</summary>
+    <Fact>
+    Public Sub Venta_de_tienda_por_cola_se_lista_cobrada()
+        Dim id = New DocumentoVentaAsincrono_BL().NuevoComercialAsincrono(New DocumentoVentaAsincrono_BE With {.Codigo_Documento = "03", .Numero_Serie = 1,
+            .Numero_Documento = CInt(Now.Ticks Mod 100000000), .Fecha_Documento = Today, .Idpersona = 1, .idSucursal = 1, .Importe_Total = 139, .Codigo_Estado = "12"})
+        Assert.Equal(0D, CDec(Documento_Transaccion_BL.Listar_Todos_Cabecera(Today, Today, "a.idtransaccion=" & id, Pos:=True).Rows(0)("saldo")))
+    End Sub
+
     ''' <summary>The sales data mart (DMVentas) gives a line's net cost as "Costo Venta Neta" (costo_venta2_q).</summary>
     <Fact>
     Public Sub Venta_da_su_costo_neto_al_analisis_de_ventas()
