@@ -286,10 +286,11 @@ Partial Public Class FacturarPedidos
                     importe_total = importe_total + BED.Importe_Total
                 Next
 
-                If idpedido_tipo = 7 Then
+                If idpedido_tipo = 7 OrElse descuento_importe <> 0 Then
                     ' Only this branch takes the global discount off the summed header total and
                     ' re-derives subtotal and IGV. For example, total 236 less discount 36 gives
-                    ' 200, then subtotal 169.49 and IGV 30.51.
+                    ' 200, then subtotal 169.49 and IGV 30.51. An order of any type with a global
+                    ' discount comes here, as in 66 (a web order given one in PedidosEdit).
                     If chIncluyeIGV.EditValue = "N" Then
                         BE.Importe_Total = Format(importe_total - descuento_importe, "n")
                         BE.Importe_SubTotal = Format(BE.Importe_Total / (1 + (IGV / 100)), "n")

@@ -292,10 +292,16 @@ Partial Public Class FacturarPedidos
         P_IGV = P_NETO * (IGV / 100)
         P_TOTAL = P_NETO + P_IGV
 
+        ' The order's global discount with IGV, as Nuevo takes it from the focused order: shown in the discount, and taken off a
+        ' total with IGV ("N"), so an order of 567.70 with 23.60 off shows 544.10, the total saved.
+        Dim descuento_pedido As Decimal = If(TBDet.Rows.Count = 0, 0D, CDec(gvPrincipal.GetFocusedRowCellValue("importe_descuento")))
+        P_DSCTO += descuento_pedido
+
         ' With "N", P_NETO is treated as tax-inclusive and the net is extracted from it. At an IGV
         ' of 18, 118 gives a net of 100, tax of 18 and a total of 118. Otherwise tax is added on
         ' top, so 100 gives 18 tax and a total of 118.
         If chIncluyeIGV.EditValue = "N" Then
+            P_NETO -= descuento_pedido
             txtImporteDescuento.EditValue = P_DSCTO
             txtImporteNeto.EditValue = P_NETO / (1 + (IGV / 100))
             txtImporteImpuesto.EditValue = txtImporteNeto.EditValue * (IGV / 100)

@@ -275,15 +275,19 @@ Public Class PantallasOtrasTests
             .PORCENTAJE_IMPUESTO = 18, .DESCUENTO_IMPORTE = 5D, .IMPORTE_TOTAL = 173.9D,
             .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 89.9D, .PRECIO_PUBLICO = 76.1864D, .IMPORTE_TOTAL = 179.8D}})}
         Aprobado(ped)
+        Dim mostrado = ""
         Using pantalla As New GeneraDocMasivos
             pantalla.Show()
             For Each parte In {1, 2}
                 Elegido(pantalla, ped)
                 Ctl(pantalla, "gvDetalle").SetRowCellValue(0, "atender_ahora", 1D)
+                mostrado &= Ctl(pantalla, "txtImporteDescuento").Text & " " & Ctl(pantalla, "txtImporteTotal").Text & ","
                 Facturado(pantalla)
             Next
         End Using
         Assert.Equal("5.90 173.90", CStr(Ejecutar("SELECT SUM(importe_descuento) || ' ' || SUM(importe_total) FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
+        ' Before each Nuevo the screen shows the discount and total that part is saved with (issue 76 item 3: the first showed 0.00 and 89.90).
+        Assert.Equal("5.90 84.00,0.00 89.90,", mostrado)
     End Sub
 
     Private Shared Sub Aprobado(ped As Pedidos_BE)
