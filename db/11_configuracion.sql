@@ -217,7 +217,8 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (40, 'idsucursal', 'sucursal', 'Sucursales', 'SELECT a.idsucursal, a.sucursal, a.idempresa FROM m_sucursales a WHERE a.codigo_estado = ''01'''),
     (53, 'idprecio', 'descripcion', 'Tipos de precio', 'SELECT a.idprecio, a.descripcion, a.identificador FROM tipo_precio a WHERE a.codigo_estado = ''01'''),
     (55, 'idlista', 'lista', 'Listas de precios', 'SELECT a.idlista, a.lista, a.abreviado, a.codigo_moneda, a.flag_maestro, a.flag_puntoventa FROM lista_precio a WHERE a.codigo_estado = ''01'''),
-    (5086, 'idpersona', 'persona', 'Personas', 'SELECT a.idpersona, a.persona, a.numero_identidad, t.tipo AS tipo_persona FROM persona a JOIN persona_tipo t ON t.idpersona = a.idpersona WHERE a.codigo_estado = ''01'''),
+    -- 5086 (ninguno) serves persons (filtered by tipo_persona) and documents (filtered by flag_venta, codigo_documento): its callers' filters pick one.
+    (5086, 'codigo', 'descripcion', 'Personas y documentos', 'SELECT CAST(a.idpersona AS varchar(20)) AS codigo, a.persona AS descripcion, a.numero_identidad, t.tipo AS tipo_persona, NULL AS codigo_documento, NULL AS flag_venta FROM persona a JOIN persona_tipo t ON t.idpersona = a.idpersona WHERE a.codigo_estado = ''01'' UNION ALL SELECT d.codigo_documento, d.documento, NULL, NULL, d.codigo_documento, d.flag_venta FROM documento d WHERE d.codigo_estado = ''01'''),
     (5324, 'idimpresora', 'marca', 'Impresoras', 'SELECT a.idimpresora, a.marca, a.codigo, a.ruta, a.uso, a.cantidad_columnas FROM impresoras a WHERE a.codigo_estado = ''01''');
 
 INSERT INTO mb_demo.encuesta_pregunta (idencuesta, idpregunta, pregunta, idtipopregunta, orden, idempresa, idsucursal) VALUES

@@ -114,3 +114,38 @@ SELECT 1, 'DOCUMENTO DE VENTA', $$<?xml version="1.0" encoding="utf-8"?>
 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 1 AND plantilla = 'DOCUMENTO DE VENTA');
 UPDATE mb_demo.documento_serie SET idplantilla = (SELECT MIN(idplantilla) FROM mb_demo.plantilla WHERE idtipo = 1 AND plantilla = 'DOCUMENTO DE VENTA')
 WHERE codigo_documento IN ('001', '003') AND idplantilla = 0;
+-- The template that the seeded guide series prints through (RPTGuiaRemision's layout): the mass printing (195) and the
+-- Parte de Salida's guide write the series' archivo to a file and load it, and print nothing for a series without one.
+INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
+SELECT 2, 'GUIA DE REMISION', $$<?xml version="1.0" encoding="utf-8"?>
+<XtraReport DataMember="" Landscape="false" DisplayName="Guía de remisión">
+  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="100">
+    <Control Type="XRLabel" Name="lbTitulo" Text="Guía de remisión" Visible="true" X="0" Y="0" Width="650" Height="20" />
+    <Control Type="XRLabel" Name="lb_numero_guia" Text="" Visible="true" X="0" Y="20" Width="650" Height="20">
+      <Binding Property="Text" Member="numero_guia" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_fecha_emision" Text="" Visible="true" X="0" Y="40" Width="650" Height="20">
+      <Binding Property="Text" Member="fecha_emision" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_destinatario" Text="" Visible="true" X="0" Y="60" Width="650" Height="20">
+      <Binding Property="Text" Member="destinatario" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_motivo_traslado" Text="" Visible="true" X="0" Y="80" Width="650" Height="20">
+      <Binding Property="Text" Member="motivo_traslado" Format="" Parameter="" />
+    </Control>
+  </Control>
+  <Control Type="DetailBand" Name="Detail" Text="" Visible="true" X="0" Y="0" Width="0" Height="20">
+    <Control Type="XRLabel" Name="lb_codigo_producto" Text="" Visible="true" X="0" Y="0" Width="150" Height="20">
+      <Binding Property="Text" Member="codigo_producto" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_descripcion" Text="" Visible="true" X="150" Y="0" Width="400" Height="20">
+      <Binding Property="Text" Member="descripcion" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_cantidad" Text="" Visible="true" X="550" Y="0" Width="100" Height="20">
+      <Binding Property="Text" Member="cantidad" Format="" Parameter="" />
+    </Control>
+  </Control>
+</XtraReport>$$, 'S'
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 2 AND plantilla = 'GUIA DE REMISION');
+UPDATE mb_demo.documento_serie SET idplantilla = (SELECT MIN(idplantilla) FROM mb_demo.plantilla WHERE idtipo = 2 AND plantilla = 'GUIA DE REMISION')
+WHERE codigo_documento = '005' AND idplantilla = 0;

@@ -358,7 +358,7 @@ Public Class ImpresionMasivaDocumentos
             tablaSeries = Documento_Serie_BL.Lista_CB(Codigo_documento, "a.idsucursal='" & ConfigurationManager.AppSettings("idsucursal") & "'", 0)
             Dim poss As Integer = 0
             For Each r3 As DataRow In tablaSeries.Rows
-                If r3("serie") = cboSeries.EditValue Then
+                If r3("numero_serie") = cboSeries.EditValue Then
                     Exit For
                 End If
                 poss += 1

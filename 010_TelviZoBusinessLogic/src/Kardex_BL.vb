@@ -21,7 +21,7 @@ Public Class Kardex_BL
         "d.precio_unitario, d.costo_movimiento, d.costo_movimientod, d.precio_venta, d.importe_total, d.idorden, d.idrequerimiento, d.idsolicitud, d.idpedido, " &
         "d.idseparacion, d.idkardex_referencia, d.idmaquinaria, d.partida, d.numero_lote, d.glosa_detalle, d.cantidad_facturada, d.cantidad_devuelta, d.codigo_estado, " &
         "d.porc_descuento, d.cantidad * d.precio_unitario * d.porc_descuento / 100 AS descuento, d.importe_subtotal, d.importe_impuesto, d.glosa_detalle AS glosa, d.idkardex_referencia AS idguia, " &
-        "k.idalmacen, k.fecha, k.tipo_movimiento, p.codigo_barras, p.flag_inafecto, p.flag_no_kardex, p.codigo_caja, p.codigo_botella, " &
+        "k.idalmacen, k.fecha, k.tipo_movimiento, p.codigo_barras, p.codigo_padre, p.color, p.talla, p.producto_padre AS generico, p.flag_inafecto, p.flag_no_kardex, p.codigo_caja, p.codigo_botella, " &
         "CAST(NULL AS varchar(50)) AS codigo_producto_conversion, CAST(NULL AS varchar(50)) AS codigo_compra, CAST(NULL AS varchar(20)) AS cuenta_consumo, " &
         "CAST(NULL AS varchar(20)) AS cuenta_costo, 0 AS iditem_frente, d.cantidad AS cajas, CAST(0 AS numeric(18,4)) AS botellas, " &
         "CAST(0 AS numeric(18,4)) AS stock_cajas, CAST(0 AS numeric(18,4)) AS stock_botellas, " &
@@ -67,7 +67,7 @@ Public Class Kardex_BL
                            "AND (@a = 0 OR k.idalmacen = @a) ORDER BY d.idkardex, d.secuencia", "@id", Id(IdKardex), "@a", Id(IdAlmacen))
     End Function
 
-    ''' <summary>The document by its id, or by series, number and document type; with its lines.</summary>
+    ''' <summary>The document by its id, or by series, number and document type; with its lines; an empty one (IdKardex 0) when there is none, as the mass printing (195) reads a gap in its range.</summary>
     Public Shared Function Obtener_Cabecera(ByVal IdKardex As Object, Optional ByVal Numero_Documento As Object = Nothing, Optional ByVal Codigo_Documento As Object = Nothing) As Kardex_BE
         Dim dt As DataTable
         If Codigo_Documento Is Nothing Then
@@ -86,7 +86,7 @@ Public Class Kardex_BL
     End Function
 
     Private Shared Function Llenar(dt As DataTable) As Kardex_BE
-        If dt.Rows.Count = 0 Then Return Nothing
+        If dt.Rows.Count = 0 Then Return New Kardex_BE
         Dim BE = Datos.Llenar(dt.Rows(0), New Kardex_BE)
         BE.Detalles = New List(Of Kardex_BE.DetalleBE)
         For Each r As DataRow In Datos.Tabla(Detalle & " AND d.idkardex = @id ORDER BY d.secuencia", "@id", BE.IdKardex).Rows
@@ -613,11 +613,15 @@ Public Class Kardex_BL
         Datos.Ejecutar("UPDATE kardex SET flag_enviado_cola = 'S' WHERE idreposicion = @r", "@r", Id(IdReposicion))
     End Sub
 
-    ''' <summary>The guide's print data set: cabecera (the documents) and detalle (their lines), filled by the screen.</summary>
+    ''' <summary>The guide's print data set: one empty table GUIA_REMISION with the columns the screens fill (a row per line of each guide).</summary>
     Public Shared Function listaGuiaRemision() As DataSet
-        Dim ds As New DataSet("GuiaRemision")
-        ds.Tables.Add(Datos.Tabla(Cabecera & " AND 1 = 0")) : ds.Tables(0).TableName = "cabecera"
-        ds.Tables.Add(Datos.Tabla(Detalle & " AND 1 = 0")) : ds.Tables(1).TableName = "detalle"
+        Dim ds = OrdenDistribucion_BL.Esquema("DireccionCliente", "almacen_origen", "botellas", "brevete_transportista", "cajas", "cantidad", "cliente_telefono_fijo",
+            "cliente_telefono_movil", "codigo_barras", "codigo_padre", "codigo_producto", "color", "comprobante", "conductor_transportista", "constancia_inscripcion_transportista",
+            "descripcion", "descripcion2", "destinatario", "direccion_entrega", "direccion_salida", "direccion_sucursal", "fecha_emision", "fecha_traslado", "folio", "generico", "glosa",
+            "idmovimiento", "idreposicion", "importe_subtotal", "moneda", "motivo_traslado", "numero_guia", "obs_det", "obs_ot", "placa_transportista", "precio_unitario",
+            "proyecto", "ruc", "ruc_transportista", "simbolo_moneda", "sucursal_destino", "talla", "transportista", "unidad_medida", "vehiculo_transportista", "vendedor",
+            "vendedor_telefono")
+        ds.Tables(0).TableName = "GUIA_REMISION"
         Return ds
     End Function
 

@@ -191,4 +191,38 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
+    ''' <summary>Impresión Masiva Documentos (195): the Documento finder (kind ninguno, which two persons' finders share) finds the guide and
+    ''' the invoice series; Vista Previa of a range shows its saved guide (skipping the missing number before it) and its saved invoice.</summary>
+    <Fact>
+    Public Sub ImpresionMasivaMuestraGuiasYFacturasDelRango()
+        Dim numero = CInt(Ejecutar("SELECT COALESCE(MAX(numero_documento), 0) + 2 FROM kardex WHERE codigo_documento = '005' AND numero_serie = 1"))
+        Dim guia = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "005", .Numero_Serie = 1, .Numero_Documento = numero, .IdMovimiento = 2,
+            .Tipo_Persona = 1, .IdPersona = 774, .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 3}})},
+            Nothing, Nothing, Nothing, Nothing)
+        Dim factura As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 774, .Codigo_Moneda = "01",
+            .Codigo_ForPag = "003", .Importe_Total = 59, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({
+            New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Cantidad = 1, .Precio_Unitario = 59, .Importe_Total = 59}})}
+        Documento_Transaccion_BL.Nuevo(factura, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Try
+            Using pantalla As New ImpresionMasivaDocumentos
+                pantalla.Show()
+                For Each caso In {("GUIA", "005", numero - 1, numero, "Guía de remisión", "JEAN CLASICO AZUL 30"),
+                                  ("", "001", factura.Numero_Documento, factura.Numero_Documento, "Documento de venta", "JEAN CLASICO NEGRO 32")}
+                    If caso.Item1 <> "" Then Ctl(pantalla, "cboDocumento").Buscar(False, caso.Item1) Else Ctl(pantalla, "cboDocumento").Codigo = caso.Item2
+                    Assert.Equal(caso.Item2, pantalla.Codigo_documento)
+                    Ctl(pantalla, "txtDesde").EditValue = caso.Item3
+                    Ctl(pantalla, "txtHasta").EditValue = caso.Item4
+                    pantalla.impresion("S")
+                    Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(v) v.Text = caso.Item5)
+                    Assert.Contains(caso.Item6, vista.Controls.OfType(Of TextBox).Single().Text)
+                    vista.Close()
+                Next
+            End Using
+        Finally
+            Kardex_BL.eliminar(guia)
+            Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @t", "@t", factura.IdTransaccion)
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @t", "@t", factura.IdTransaccion)
+        End Try
+    End Sub
+
 End Class
