@@ -16,7 +16,7 @@ Public Class Kardex_BL
         "FROM kardex a LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen_movimiento m ON m.idmovimiento = a.idmovimiento " &
         "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1"
 
-    Friend Const Detalle As String = "SELECT d.idkardex, d.secuencia, d.codigo_producto, p.producto, d.codigo_unimed, d.codigo_unimed AS unidad_medida, d.cantidad, " &
+    Friend Const Detalle As String = "SELECT d.idkardex, d.secuencia, d.codigo_producto, p.producto, COALESCE(p.producto2, '') AS producto2, d.codigo_unimed, d.codigo_unimed AS unidad_medida, d.cantidad, " &
         "(SELECT u.codigo_tributario FROM unidad_medida u WHERE u.codigo_unimed = d.codigo_unimed) AS codigo_unimed_sunat, " &
         "d.precio_unitario, d.costo_movimiento, d.costo_movimientod, d.precio_venta, d.importe_total, d.idorden, d.idrequerimiento, d.idsolicitud, d.idpedido, " &
         "d.idseparacion, d.idkardex_referencia, d.idmaquinaria, d.partida, d.numero_lote, d.glosa_detalle, d.cantidad_facturada, d.cantidad_devuelta, d.codigo_estado, " &
