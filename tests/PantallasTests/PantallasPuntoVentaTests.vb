@@ -95,6 +95,20 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>The quick sale's payment dialog opens with cash chosen; its Cash button clicked keeps it chosen, as F1 does, so an amount typed
+    ''' with Enter is paid in cash. The click lifted the button and the amount was taken as no payment.</summary>
+    <Fact>
+    Public Sub Cobro_de_venta_rapida_en_efectivo_al_pulsar_su_boton()
+        Using pantalla As New VentaRapidaRetailFormaPago With {.Cambiar_FPV = True, .Flag_Venta_Rapida = True, .S_Total = 10,
+                .Tabla_FPV = TelviZo.BusinessLogic.DocumentoVenta_BL.Listar_Todos_Movimientos(0, Date.MinValue, Date.MinValue)}
+            pantalla.Show()
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(pantalla, "btnEfectivoSoles"), {EventArgs.Empty})
+            Ctl(pantalla, "txtImporte").EditValue = 10
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ctl(pantalla, "txtImporte"), {New KeyEventArgs(Keys.Enter)})
+            Assert.Equal(10D, CDec(pantalla.Tabla_FPV.Select("codigo_forma_pagoventa = '001'").Single()("importe_total")))
+        End Using
+    End Sub
+
     ''' <summary>A Convenio taken in the quick sale (cbConvenios, a promotion of the engine with its agreement) gives the sale's product line the
     ''' agreement's discount.</summary>
     <Fact>

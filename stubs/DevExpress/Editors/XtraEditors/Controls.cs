@@ -157,6 +157,12 @@ namespace DevExpress.XtraEditors
                     if (c != this && c is CheckButton b && b.GroupIndex == GroupIndex) b.Checked = false;
             base.OnCheckedChanged(e);
         }
+        protected override void OnClick(EventArgs e)
+        {
+            // a grouped button that is down stays down when clicked: one of its group is always down
+            AutoCheck = !(Checked && GroupIndex >= 0);
+            base.OnClick(e);
+        }
     }
 
     public class PanelControl : Panel, ISupportInitialize
