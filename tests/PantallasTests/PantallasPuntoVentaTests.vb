@@ -377,6 +377,9 @@ Public Class PantallasPuntoVentaTests
                                             For Each f In Application.OpenForms.OfType(Of Encuesta)().ToList()
                                                 f.Close()
                                             Next
+                                            For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion)().ToList() ' the rules of vouchers in force ask to leave them null
+                                                f.Aceptar(True)
+                                            Next
                                             Dim documento = Application.OpenForms.OfType(Of FacturaBoletaDocManual)().FirstOrDefault(Function(f) f.Visible)
                                             If documento IsNot Nothing Then documento.Aceptar("068") : Return
                                             Dim pago = Application.OpenForms.OfType(Of VentaRapidaRetailFormaPago)().FirstOrDefault(Function(f) f.Visible)
