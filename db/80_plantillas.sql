@@ -119,7 +119,7 @@ WHERE codigo_documento IN ('001', '003') AND idplantilla = 0;
 INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
 SELECT 2, 'GUIA DE REMISION', $$<?xml version="1.0" encoding="utf-8"?>
 <XtraReport DataMember="" Landscape="false" DisplayName="Guía de remisión">
-  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="100">
+  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="160">
     <Control Type="XRLabel" Name="lbTitulo" Text="Guía de remisión" Visible="true" X="0" Y="0" Width="650" Height="20" />
     <Control Type="XRLabel" Name="lb_numero_guia" Text="" Visible="true" X="0" Y="20" Width="650" Height="20">
       <Binding Property="Text" Member="numero_guia" Format="" Parameter="" />
@@ -132,6 +132,15 @@ SELECT 2, 'GUIA DE REMISION', $$<?xml version="1.0" encoding="utf-8"?>
     </Control>
     <Control Type="XRLabel" Name="lb_motivo_traslado" Text="" Visible="true" X="0" Y="80" Width="650" Height="20">
       <Binding Property="Text" Member="motivo_traslado" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_ruc" Text="" Visible="true" X="0" Y="100" Width="650" Height="20">
+      <Binding Property="Text" Member="ruc" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_direccion_salida" Text="" Visible="true" X="0" Y="120" Width="650" Height="20">
+      <Binding Property="Text" Member="direccion_salida" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_direccion_entrega" Text="" Visible="true" X="0" Y="140" Width="650" Height="20">
+      <Binding Property="Text" Member="direccion_entrega" Format="" Parameter="" />
     </Control>
   </Control>
   <Control Type="DetailBand" Name="Detail" Text="" Visible="true" X="0" Y="0" Width="0" Height="20">

@@ -88,6 +88,8 @@ Public Class Kardex_BL
     Private Shared Function Llenar(dt As DataTable) As Kardex_BE
         If dt.Rows.Count = 0 Then Return New Kardex_BE
         Dim BE = Datos.Llenar(dt.Rows(0), New Kardex_BE)
+        ' A document without a name of its own (a sale's guide) is addressed to its person, as its print names the recipient.
+        If String.IsNullOrEmpty(BE.Nombre) Then BE.Nombre = dt.Rows(0)("persona").ToString()
         BE.Detalles = New List(Of Kardex_BE.DetalleBE)
         For Each r As DataRow In Datos.Tabla(Detalle & " AND d.idkardex = @id ORDER BY d.secuencia", "@id", BE.IdKardex).Rows
             BE.Detalles.Add(Datos.Llenar(r, New Kardex_BE.DetalleBE))
@@ -107,9 +109,13 @@ Public Class Kardex_BL
         Return If(BE.Codigo_Documento = "007" OrElse BE.Codigo_Documento = "040" OrElse BE.Codigo_Documento = "035", "E", "S")
     End Function
 
-    ''' <summary>Writes the document and its lines in the lote; numbers it from the warehouse's counter when it has no number.</summary>
+    ''' <summary>Writes the document and its lines in the lote; numbers it when it has no number (a guide from its series, others from the warehouse's counter).</summary>
     Friend Shared Function Grabar(l As Datos.Lote, BE As Kardex_BE, Optional Auditar As Boolean = True) As Integer
         BE.Tipo_movimiento = Tipo(l, BE)
+        ' A guide takes its series' next number, the one its screen proposed.
+        If BE.Numero_Documento = 0 AndAlso BE.Codigo_Documento = "005" Then
+            BE.Numero_Documento = Id(l.Escalar("UPDATE documento_serie SET numero_actual = COALESCE(numero_actual, 0) + 1 WHERE codigo_documento = '005' AND numero_serie = @s RETURNING numero_actual", "@s", BE.Numero_Serie))
+        End If
         If BE.Numero_Documento = 0 Then
             Dim col = If(BE.Tipo_movimiento = "E", "num_ingreso", "num_salida")
             l.Ejecutar("UPDATE almacen SET " & col & " = COALESCE(" & col & ", 0) + 1 WHERE idalmacen = @a", "@a", BE.IdAlmacen)

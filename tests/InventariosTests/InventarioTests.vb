@@ -134,4 +134,25 @@ Public Class InventarioTests
         Assert.Equal(-2D, CDec(linea("diferencia")))
     End Sub
 
+    ''' <summary>A guide saved without a number (as Guías Corporativas saves a new one, which shows its series' next) takes its series' next number, not the warehouse's.</summary>
+    <Fact>
+    Public Sub Guia_sin_numero_toma_el_siguiente_de_su_serie()
+        Dim p As String = Nothing, a = Almacen(p)
+        Parte(a, True, p, 5, Now.AddMinutes(-1))
+        Dim siguiente = CInt(SeriesDocumento_BL.buscaCorrelativoPorDocumentoPorSerie("005", 1, 0).Rows(0)("numero_actual")) + 1
+        Dim id = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = a, .IdMovimiento = 2, .Codigo_Documento = "005", .Numero_Serie = 1, .Fecha = Now, .Codigo_Moneda = "01",
+            .Tipo_Persona = 1, .IdPersona = 15, .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = 1}})}, Nothing, Nothing, Nothing, Nothing)
+        Assert.True(Kardex_BL.Obtener_Cabecera(id).Numero_Documento >= siguiente)
+    End Sub
+
+    ''' <summary>A document saved with its person and no name of its own (as a sale's guide is) is read with the person's name, the recipient its print shows.</summary>
+    <Fact>
+    Public Sub Documento_sin_nombre_se_lee_con_el_de_su_persona()
+        Dim p As String = Nothing, a = Almacen(p)
+        Parte(a, True, p, 5, Now.AddMinutes(-1))
+        Dim id = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = a, .IdMovimiento = 2, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .Tipo_Persona = 1, .IdPersona = 15,
+            .Nombre = "", .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = 1}})}, Nothing, Nothing, Nothing, Nothing)
+        Assert.Equal("CLIENTE DEMO S.A.C.", Kardex_BL.Obtener_Cabecera(id).Nombre)
+    End Sub
+
 End Class
