@@ -210,7 +210,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (8, 'area_trabajo', 'descripcion', 'Areas de trabajo', 'SELECT a.area_trabajo, a.descripcion FROM m_area_trabajo a WHERE a.codigo_estado = ''01'''),
     (12, 'idproyecto', 'proyecto', 'Proyectos', 'SELECT a.idproyecto, a.proyecto, a.proyecto AS descripcion, a.direccion, a.centro_costo, a.responsable_proyecto, a.fecha_inicio, a.aprueba_programacion_pagos, a.entrega_programacion_pagos, a.recibe_programacion_pagos FROM proyecto a WHERE a.codigo_estado = ''01'''),
     (14, 'codigo_documento', 'documento', 'Documentos', 'SELECT a.* FROM documento a WHERE a.codigo_estado = ''01'''),
-    (23, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
+    (23, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona_lista a'),
     (27, 'idalmacen', 'almacen', 'Almacenes', 'SELECT a.idalmacen, a.almacen, a.codigo_almacen, a.abreviado, a.idsucursal, a.direccion AS "Dirección", a.flag_ajuste, a.flag_transito, a.flag_remoto, a.flag_cd, a.flag_suministro, a.flag_tela FROM almacen a WHERE a.codigo_estado = ''01'''),
     (36, 'codigo_moneda', 'moneda', 'Monedas', 'SELECT a.codigo_moneda, a.moneda, a.abreviado FROM moneda a WHERE a.codigo_estado = ''01'''),
     (38, 'codigo_usuario', 'nombre', 'Usuarios', 'SELECT a.codigo_usuario, a.nombre, a.nombre AS persona, a.cargo FROM usuario a WHERE a.codigo_estado = ''01'''),

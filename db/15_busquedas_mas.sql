@@ -2,10 +2,14 @@
 -- 11_/14_ do not define: one row each over tables of db/, with the columns the screens read from the finder's Tabla
 -- and name in its Filtro (given SQL over alias a). Kinds whose data has no table here are left out.
 -- The person and product finders share one query each (views busqueda_persona, and busqueda_producto in
--- 29_productos_vista.sql); a kind limited to one role filters tipo_persona.
+-- 29_productos_vista.sql); a kind limited to one role filters tipo_persona. The kinds that ParteEdit's finder takes
+-- (Persona, also Mov. Internos's, Lista_Todas_Personas, Lista_Presupuesto_Resumen), whose screens compare idlista with 0,
+-- give a person without a price list 0 (busqueda_persona_lista); the others give NULL (FacturarGuias tests IsDBNull(idlista)).
 CREATE OR REPLACE VIEW mb_demo.busqueda_persona AS
     SELECT p.idpersona, p.persona, p.minicodigo, p.numero_identidad, p.numero_identidad AS dni, p.tipo_identidad, ti.codigo_sunat, CAST(COALESCE(p.direccion, '') AS varchar(250)) AS direccion, CAST(COALESCE(t.direccion_entrega, p.direccion_entrega, '') AS varchar(250)) AS direccion_entrega_cliente, CAST(COALESCE(t.direccion_entrega, p.direccion_entrega, '') AS varchar(250)) AS direccion_entrega_proveedor, CAST(COALESCE(p.telefono, '') AS varchar(50)) AS telefono, CAST(COALESCE(p.email1, '') AS varchar(150)) AS email1, CAST(COALESCE(p.cumpleanio, '') AS varchar(10)) AS cumpleanio, p.ciudad, p.contacto, p.flag_pnatural, p.flag_multiple, p.flag_extranjero, p.codigo_forpag, p.idcalificacion, COALESCE((SELECT MIN(c.idcanal) FROM mb_demo.persona_canal c WHERE c.idpersona = p.idpersona), 0) AS idcanal, (SELECT MIN(c.idlista) FROM mb_demo.persona_canal c WHERE c.idpersona = p.idpersona) AS idlista, (SELECT MIN(c.idprecio) FROM mb_demo.persona_canal c WHERE c.idpersona = p.idpersona) AS idprecio, COALESCE((SELECT MIN(v.idvendedor) FROM mb_demo.persona_vendedor v WHERE v.idpersona = p.idpersona), 0) AS idvendedor, t.tipo AS tipo_persona, CAST(COALESCE(p.movil, '') AS varchar(50)) AS movil 
     FROM mb_demo.persona p JOIN mb_demo.persona_tipo t ON t.idpersona = p.idpersona LEFT JOIN mb_demo.tipo_identidad ti ON ti.tipo_identidad = p.tipo_identidad WHERE p.codigo_estado = '01';
+CREATE OR REPLACE VIEW mb_demo.busqueda_persona_lista AS
+    SELECT idpersona, persona, minicodigo, numero_identidad, dni, tipo_identidad, codigo_sunat, direccion, direccion_entrega_cliente, direccion_entrega_proveedor, telefono, email1, cumpleanio, ciudad, contacto, flag_pnatural, flag_multiple, flag_extranjero, codigo_forpag, idcalificacion, idcanal, COALESCE(idlista, 0) AS idlista, COALESCE(idprecio, 0) AS idprecio, idvendedor, tipo_persona, movil FROM mb_demo.busqueda_persona;
 
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
     (34, 'idpersona', 'persona', 'Vendedores', 'SELECT * FROM busqueda_persona a WHERE a.tipo_persona = 3'),
@@ -33,7 +37,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (5081, 'codigo_usuario', 'nombre', 'Usuarios', 'SELECT a.codigo_usuario, a.nombre, a.cargo, a.email FROM usuario a WHERE a.codigo_estado = ''01'''),
     (5082, 'codigo_documento', 'documento', 'Documentos', 'SELECT a.codigo_documento, a.documento, a.abreviado, a.codigo_tributario AS codigo_sunat, a.flag_venta, a.flag_notacredito, a.flag_notadebito, a.flag_requerimiento, a.flag_almacen, a.flag_compra, a.flag_serie FROM documento a WHERE a.codigo_estado = ''01'''),
     (5084, 'codigo_producto', 'producto', 'Productos', 'SELECT * FROM busqueda_producto a'),
-    (5085, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
+    (5085, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona_lista a'),
     (5087, 'codigo_vendedor', 'vendedor', 'Vendedores', 'SELECT a.codigo_vendedor, a.vendedor, a.vendedor AS persona, a.documento_identidad AS numero_identidad, NULLIF(a.idpersona, 0) AS idpersona, (SELECT MIN(t.tipo) FROM persona_tipo t WHERE t.idpersona = a.idpersona) AS tipo_persona, a.abreviado, a.direccion, a.telefono FROM vendedor a WHERE a.codigo_estado = ''01'''),
     (5088, 'idlinea', 'linea', 'Líneas', 'SELECT a.idlinea, a.linea, a.abreviado, a.idcategoria FROM familia_linea a WHERE a.codigo_estado = ''01'''),
     (5089, 'codigo_marca', 'marca', 'Marcas', 'SELECT a.codigo_marca, a.marca, a.abreviado FROM marca a WHERE a.codigo_estado = ''01'''),
@@ -89,7 +93,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (5142, 'idpersona', 'persona', 'Vendedores', 'SELECT * FROM busqueda_persona a WHERE a.tipo_persona = 3'),
     (5146, 'codigo_producto', 'producto', 'Productos', 'SELECT * FROM busqueda_producto a'),
     (5147, 'idalmacen', 'almacen', 'Almacenes', 'SELECT a.idalmacen, a.almacen, a.codigo_almacen, a.abreviado, a.direccion, a.idempresa, a.idsucursal, a.flag_ajuste, a.flag_transito FROM almacen a WHERE a.codigo_estado = ''01'''),
-    (5149, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona a'),
+    (5149, 'idpersona', 'persona', 'Personas', 'SELECT * FROM busqueda_persona_lista a'),
     (5150, 'iddistribucion', 'observacion', 'Ordenes de distribución', 'SELECT a.iddistribucion, COALESCE(NULLIF(a.observacion, ''''), CAST(a.iddistribucion AS varchar(20))) AS observacion, a.observacion AS observaciones, a.fecha_emision, a.idvendedor, a.idzona AS zona, a.flag_logistica, a.flag_tesoreria, a.idvoucher_liquidacion AS idvoucher, a.idauditoria, a.codigo_estado FROM orden_distribucion a'),
     (5151, 'codigo_usuario', 'nombre', 'Usuarios', 'SELECT a.codigo_usuario, a.nombre, a.cargo, a.email FROM usuario a WHERE a.codigo_estado = ''01'''),
     (5156, 'idpersona', 'persona', 'Vendedores', 'SELECT * FROM busqueda_persona a WHERE a.tipo_persona = 3'),

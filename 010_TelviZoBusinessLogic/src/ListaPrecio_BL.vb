@@ -23,7 +23,7 @@ Public Class ListaPrecio_BL
     ''' <summary>The price of the product in the list and price type (keys: the columns of the price row; empty when it has none).</summary>
     Public Shared Function traerPrecioPorProducto(ByVal IdLista As Object, ByVal IdPrecio As Object, ByVal Codigo_Producto As Object) As Hashtable
         Dim h As New Hashtable
-        Dim dt = Datos.Tabla(Detalle & " WHERE d.idlista = @l AND d.idprecio = @p AND d.codigo_producto = @c", "@l", CInt(Val(If(IdLista, 0))), "@p", CInt(Val(If(IdPrecio, 0))),
+        Dim dt = Datos.Tabla(Detalle & " WHERE d.idlista = @l AND d.idprecio = @p AND d.codigo_producto = @c", "@l", Kardex_BL.Id(IdLista), "@p", Kardex_BL.Id(IdPrecio),
                              "@c", CStr(If(Codigo_Producto, "")))
         If dt.Rows.Count > 0 Then
             For Each col As DataColumn In dt.Columns

@@ -34,6 +34,8 @@ Public Class ProductoTests
         Assert.Equal(89.9D, CDec(precio("precio")))
         Assert.Equal("S/", precio("simbolo_moneda"))
         Assert.Equal(0, ListaPrecio_BL.traerPrecioPorProducto(1, 1, "NO-EXISTE").Count)
+        ' a customer without a price list: the persons finder gives its idlista and idprecio as NULL
+        Assert.Equal(0, ListaPrecio_BL.traerPrecioPorProducto(DBNull.Value, DBNull.Value, "1000100001").Count)
     End Sub
 
     <Fact>
