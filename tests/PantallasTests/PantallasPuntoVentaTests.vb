@@ -405,6 +405,26 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>The quick sale answers its keys, as its buttons say: F4 turns the finder to the customer (Cliente [F4]) and F2 back to the
+    ''' product. The ribbon's items did not answer their shortcuts, so a key changed nothing and the cashier had to click.</summary>
+    <Fact>
+    Public Sub Venta_rapida_responde_a_sus_teclas()
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Dim texto As Control = Ctl(pantalla, "busGeneral").popTexto
+            ' The key as the keyboard sends it to the finder's box, through the program's message loop.
+            Dim enviar = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethods(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).
+                First(Function(x) x.Name = "PostMessage" AndAlso x.GetParameters().Length = 4)
+            For Each tecla In {Keys.F4, Keys.F2}
+                enviar.Invoke(Nothing, {texto.Handle, [Enum].ToObject(enviar.GetParameters()(1).ParameterType, &H100), New IntPtr(tecla), IntPtr.Zero})
+                Dim esperado = If(tecla = Keys.F4, "Cliente: ", "Producto: ")
+                Esperar(Function() CStr(Ctl(pantalla, "lbGeneral").Text) = esperado)
+                Assert.Equal(esperado, CStr(Ctl(pantalla, "lbGeneral").Text))
+            Next
+        End Using
+    End Sub
+
     ''' <summary>The quick sale costs a line at the product's unit cost (the finder's costo_unitario, the average of its entries; it gave the
     ''' newest kardex line's costo_movimiento, a line's total).</summary>
     <Fact>

@@ -1,5 +1,6 @@
 // Stand-in for DevExpress.XtraBars.Ribbon: a RibbonControl is a strip with a tab per RibbonPage; each page shows
-// its groups' item links as ToolStrip buttons (the same bar items, raising ItemClick). RibbonStatusBar is a strip too.
+// its groups' item links as ToolStrip buttons (the same bar items, raising ItemClick and answering their
+// ItemShortcut keys on the form, as bars do). RibbonStatusBar is a strip too.
 using System;
 using System.Collections.ObjectModel;
 using System.ComponentModel;
@@ -52,7 +53,7 @@ namespace DevExpress.XtraBars.Ribbon
         readonly TabControl tabs = new TabControl { Dock = DockStyle.Fill };
         readonly BarManager manager = new BarManager();
 
-        public RibbonControl() { Dock = DockStyle.Top; Height = 110; Controls.Add(tabs); }
+        public RibbonControl() { Dock = DockStyle.Top; Height = 110; Controls.Add(tabs); manager.Form = this; }
 
         public RibbonPageCollection Pages { get; } = new RibbonPageCollection();
         public BarItems Items => manager.Items;
