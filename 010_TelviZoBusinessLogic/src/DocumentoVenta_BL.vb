@@ -350,8 +350,7 @@ Public Class DocumentoVenta_BL
                         "@ref", If(BE.Codigo_Movimiento_Caja_Ref > 0, BE.Codigo_Movimiento_Caja_Ref, BE.Idtransaccion_referencia))
         If s.Rows.Count = 0 Then Return False
         BE.Numero_Serie = CInt(s.Rows(0)("numero_serie"))
-        BE.Numero_Documento = CInt(l.Escalar("UPDATE documento_serie SET numero_actual = COALESCE(numero_actual, 0) + 1 WHERE codigo_documento = @doc AND numero_serie = @s RETURNING numero_actual",
-                                             "@doc", BE.Codigo_Documento, "@s", BE.Numero_Serie))
+        BE.Numero_Documento = Documento_Serie_BL.Siguiente(l, BE.Codigo_Documento, BE.Numero_Serie)
         BE.Documento = CStr(s.Rows(0)("serie")) & "-" & Format(BE.Numero_Documento, "00000000")
         Return True
     End Function

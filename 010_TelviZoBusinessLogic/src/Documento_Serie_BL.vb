@@ -68,6 +68,12 @@ Public Class Documento_Serie_BL
         Return BE
     End Function
 
+    ''' <summary>Takes the series' next number (numero_actual + 1, moving the series on to it), in the lote that saves the document.</summary>
+    Friend Shared Function Siguiente(ByVal l As Datos.Lote, ByVal Codigo_Documento As String, ByVal Numero_Serie As Integer) As Integer
+        Return CInt(l.Escalar("UPDATE documento_serie SET numero_actual = COALESCE(numero_actual, 0) + 1 WHERE codigo_documento = @doc AND numero_serie = @s RETURNING numero_actual",
+                              "@doc", Codigo_Documento, "@s", Numero_Serie))
+    End Function
+
     ''' <summary>Moves the series on to Numero when a document used it (never back), in the lote that saves the document.</summary>
     Friend Shared Sub Avanzar(ByVal l As Datos.Lote, ByVal Codigo_Documento As String, ByVal Numero_Serie As Integer, ByVal Numero As Integer)
         l.Ejecutar("UPDATE documento_serie SET numero_actual = @n WHERE codigo_documento = @d AND numero_serie = @s AND COALESCE(numero_actual, 0) < @n",

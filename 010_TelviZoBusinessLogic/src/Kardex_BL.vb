@@ -114,7 +114,7 @@ Public Class Kardex_BL
         BE.Tipo_movimiento = Tipo(l, BE)
         ' A guide takes its series' next number, the one its screen proposed.
         If BE.Numero_Documento = 0 AndAlso BE.Codigo_Documento = "005" Then
-            BE.Numero_Documento = Id(l.Escalar("UPDATE documento_serie SET numero_actual = COALESCE(numero_actual, 0) + 1 WHERE codigo_documento = '005' AND numero_serie = @s RETURNING numero_actual", "@s", BE.Numero_Serie))
+            BE.Numero_Documento = Documento_Serie_BL.Siguiente(l, "005", BE.Numero_Serie)
         End If
         If BE.Numero_Documento = 0 Then
             Dim col = If(BE.Tipo_movimiento = "E", "num_ingreso", "num_salida")
