@@ -67,6 +67,7 @@ Partial Public Class ClienteEdit
                 cboClienteCanalCliente.Codigo = canal.Idcanal
                 cboListaPrecios.Codigo = canal.Idlista
                 cboTipoPrecio.Codigo = canal.Idprecio
+                cboVendedores.Codigo = Persona_BL.Listar_Todos_ClienteVendedores(_Id_Registro).IdVendedor
             Else
                 cbTipoDoc.EditValue = "02"
                 cboClienteCanalCliente.Codigo = ConfigurationManager.AppSettings("idcanal")

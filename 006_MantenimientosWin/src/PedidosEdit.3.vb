@@ -86,6 +86,8 @@ Partial Public Class PedidosEdit
                 detalle.CODIGO_PRODUCTO = row("codigo_producto")
                 detalle.CODIGO_ESTADO = "01"
                 detalle.IMPORTE = row("importe")
+                detalle.PORCENTAJE_DESCUENTO = row("porcentaje_descuento")
+                detalle.DESCUENTO = row("descuento")
                 detalle.IMPORTE_TOTAL = row("importe_total")
                 detalle.SKU_CLIENTE = row("sku_cliente")
                 detalle.CANTIDAD_ATENDIDA = row("cantidad_atendida")

@@ -105,6 +105,8 @@ Public Class ComercialTests
                     Ctl(pantalla, "cbZona" & n).EditValue = 2
                 Next
                 Ctl(pantalla, "cboAgencia2").Codigo = "1"
+                Ctl(pantalla, "cboClienteCanalCliente").Codigo = 2   ' TIENDAS asks for a seller
+                Ctl(pantalla, "cboVendedores").Codigo = 1
                 Ctl(pantalla, "xtabPrincipal").SelectedTabPage = Ctl(pantalla, "XtraTabPage1")
                 Ctl(pantalla, "btnAgregar").PerformClick()
                 pantalla.Grabar()
@@ -113,6 +115,7 @@ Public Class ComercialTests
             Using pantalla As New ClienteEdit With {.Id_Registro = CInt(Ejecutar("SELECT idpersona FROM persona WHERE numero_identidad = @n", "@n", ruc))}
                 pantalla.Show()
                 Assert.Equal("LIMA", Ctl(pantalla, "txtCiudad").EditValue)
+                Assert.Equal("1", CStr(Ctl(pantalla, "cboVendedores").Codigo))   ' its seller, or the save stopped on "Ingrese Vendedores"
                 pantalla.Grabar()
                 Assert.Equal("1", pantalla.Tag)
             End Using

@@ -279,7 +279,7 @@ Public Class PantallasComercialPedidosTests
     End Sub
 
     <Fact>
-    Public Sub PedidosEditGuardaElTotalDeCadaLinea()
+    Public Sub PedidosEditGuardaElTotalYElDescuentoDeCadaLinea()
         Using pantalla As New PedidosEdit
             pantalla.Show()
             Dim tb = New Pedidos_BL().traerDetallePorId(0).Clone()
@@ -287,11 +287,11 @@ Public Class PantallasComercialPedidosTests
             For Each c As DataColumn In tb.Columns
                 If c.DataType Is GetType(Decimal) Then tb.Rows(0)(c) = 0D Else If c.DataType Is GetType(String) Then tb.Rows(0)(c) = "N" Else If c.DataType Is GetType(Integer) Then tb.Rows(0)(c) = 0
             Next
-            tb.Rows(0)("codigo_producto") = "1000100001" : tb.Rows(0)("cantidad") = 2D : tb.Rows(0)("importe") = 100D : tb.Rows(0)("importe_total") = 118D
+            tb.Rows(0)("codigo_producto") = "1000100001" : tb.Rows(0)("cantidad") = 2D : tb.Rows(0)("importe") = 100D : tb.Rows(0)("importe_total") = 118D : tb.Rows(0)("porcentaje_descuento") = 10D : tb.Rows(0)("descuento") = 10D
             pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
             pantalla.preparar()
             Dim BE = DirectCast(pantalla.GetType().GetField("BE", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), Pedidos_BE)
-            Assert.Equal(118D, BE.Detalles(0).IMPORTE_TOTAL)
+            Assert.Equal({118D, 10D, 10D}, {BE.Detalles(0).IMPORTE_TOTAL, BE.Detalles(0).PORCENTAJE_DESCUENTO, BE.Detalles(0).DESCUENTO})   ' the line's discount was dropped
         End Using
     End Sub
 
