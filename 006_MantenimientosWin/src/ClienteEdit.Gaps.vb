@@ -63,11 +63,12 @@ Partial Public Class ClienteEdit
                 cbZona.EditValue = BE.idzona
                 cbArea.EditValue = BE.idarea
                 cbModulo.EditValue = BE.idmodulo
-                Dim canal = Persona_BL.traerCanalCliente(_Id_Registro)
+                ' Channel and seller as Obtener read them with the person.
+                Dim canal = If(BE.CanalVenta.FirstOrDefault(), New Persona_BE.ClienteCanalVenta)
                 cboClienteCanalCliente.Codigo = canal.Idcanal
                 cboListaPrecios.Codigo = canal.Idlista
                 cboTipoPrecio.Codigo = canal.Idprecio
-                cboVendedores.Codigo = Persona_BL.Listar_Todos_ClienteVendedores(_Id_Registro).IdVendedor
+                cboVendedores.Codigo = If(BE.ClienteVendedores.FirstOrDefault(), New Persona_BE.clienteVendedoresBE).IdVendedor
             Else
                 cbTipoDoc.EditValue = "02"
                 cboClienteCanalCliente.Codigo = ConfigurationManager.AppSettings("idcanal")
