@@ -226,21 +226,25 @@ Public Class PantallasComprasInventarioTests
     End Sub
 
     ''' <summary>A saved guide's Imprimir in ParteEdit (Guías Corporativas) shows its lines: they carry producto2, which the guide's print reads.
-    ''' A customer without a price list (TORTEVEX, 774) prints too: ParteEdit's finder gives its idlista as 0, which the print compares with 0.</summary>
+    ''' A customer without a price list (TORTEVEX, 774) prints too: ParteEdit's finder gives its idlista as 0, which the print compares with 0.
+    ''' A transfer's guide (3) asks for its recipient, as a sale's (2) does, and prints it.</summary>
     <Theory>
-    <InlineData(15)>
-    <InlineData(774)>
-    Public Sub GuiaGuardadaSeImprimeDesdeParteEdit(cliente As Integer)
+    <InlineData(15, 2)>
+    <InlineData(774, 2)>
+    <InlineData(15, 3)>
+    Public Sub GuiaGuardadaSeImprimeDesdeParteEdit(cliente As Integer, movimiento As Integer)
         Dim numero = CInt(Ejecutar("SELECT COALESCE(MAX(numero_documento), 0) + 1 FROM kardex WHERE codigo_documento = '005' AND numero_serie = 1"))
-        Dim guia = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "005", .Numero_Serie = 1, .Numero_Documento = numero, .IdMovimiento = 2,
+        Dim guia = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "005", .Numero_Serie = 1, .Numero_Documento = numero, .IdMovimiento = movimiento,
             .Tipo_Persona = 1, .IdPersona = cliente, .Fecha = Now, .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 3}})},
             Nothing, Nothing, Nothing, Nothing)
         Try
             Using pantalla As New ParteEdit With {.IdRegistro = guia, .Codigo_Documento = "005", .idalmacen = 1, .origenForm = 3}
                 pantalla.Show()
+                Assert.True(Ctl(pantalla, "busAuxiliar").Visible)
                 pantalla.Imprimir("N")
                 Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(v) v.Text = "Guía de remisión")
                 Assert.Contains("JEAN CLASICO AZUL 30", vista.Controls.OfType(Of TextBox).Single().Text)
+                Assert.Contains(CStr(Ejecutar("SELECT persona FROM persona WHERE idpersona = @p", "@p", cliente)), vista.Controls.OfType(Of TextBox).Single().Text)
                 vista.Close()
             End Using
         Finally
