@@ -177,9 +177,9 @@ INSERT INTO mb_demo.almacen_movimiento (idmovimiento, movimiento_almacen, abrevi
 SELECT setval(pg_get_serial_sequence('mb_demo.almacen_movimiento', 'idmovimiento'), 11);
 -- Purchases and inventory adjustments are posted to the ledger (Kardex vs vouchers, 324/325, lists these)
 UPDATE mb_demo.almacen_movimiento SET flag_genera_voucher_contable = 'S' WHERE idmovimiento IN (1, 5, 6);
--- A sale's exit goes to a customer, as do the exits of a transfer and of a consignment (their guide's recipient): the guide
--- screens (Guías Corporativas, Mov. Internos) ask for it and print it as the recipient
-UPDATE mb_demo.almacen_movimiento SET flag_auxiliar = 'S', tipo_persona = 1 WHERE idmovimiento IN (2, 3, 7, 39, 40);
+-- A sale's exit goes to a customer, as do the exits of a transfer, of a consignment and of an itinerant route (their guide's
+-- recipient): the guide screens (Guías Corporativas, Mov. Internos) ask for it and print it as the recipient
+UPDATE mb_demo.almacen_movimiento SET flag_auxiliar = 'S', tipo_persona = 1 WHERE idmovimiento IN (2, 3, 7, 39, 40, 41);
 INSERT INTO mb_demo.almacen_movimiento_almacen (idalmacen, idmovimiento) SELECT a.idalmacen, m.idmovimiento FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;
 -- The administrator may read, write and annul every movement in the demo warehouses (only user Q edits privileges on screen)
 INSERT INTO mb_demo.almacen_privilegio (idalmacen, codigo_usuario, idmovimiento, flag_r, flag_w, flag_d) SELECT a.idalmacen, 'ADMIN', m.idmovimiento, 'S', 'S', 'S' FROM mb_demo.almacen a, mb_demo.almacen_movimiento m;

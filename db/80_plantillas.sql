@@ -158,3 +158,66 @@ SELECT 2, 'GUIA DE REMISION', $$<?xml version="1.0" encoding="utf-8"?>
 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 2 AND plantilla = 'GUIA DE REMISION');
 UPDATE mb_demo.documento_serie SET idplantilla = (SELECT MIN(idplantilla) FROM mb_demo.plantilla WHERE idtipo = 2 AND plantilla = 'GUIA DE REMISION')
 WHERE codigo_documento = '005' AND idplantilla = 0;
+-- The templates that a parte (documents 007, 008, 040) prints through, by the type that ParteEdit (Parte 5071, Logistica 5037,
+-- ParteCosto 5068, LogisticaCosto 5069) and ParteEditMovInternos (ParteConDetalleSinCosto 5076, ParteSinDetalleSinCosto 5038,
+-- ParteConDetalleCosto 5073, ParteSinDetalleCosto 5074) ask of Plantilla_BL.Lista_CB for Cantidades and Costos; they bind the
+-- columns of Rpt_Logistica_BL.Listar_Parte, whose last row carries the summary that the footer reads.
+INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
+SELECT t.idtipo, 'PARTE', replace(replace(replace($$<?xml version="1.0" encoding="utf-8"?>
+<XtraReport DataMember="" Landscape="false" DisplayName="Parte@TITULO">
+  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="120">
+    <Control Type="XRLabel" Name="lb_empresa" Text="" Visible="true" X="0" Y="0" Width="650" Height="20">
+      <Binding Property="Text" Member="empresa" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_movimiento" Text="" Visible="true" X="0" Y="20" Width="650" Height="20">
+      <Binding Property="Text" Member="movimiento" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_documento" Text="" Visible="true" X="0" Y="40" Width="650" Height="20">
+      <Expression Event="BeforePrint" Property="Text" Value="'Nro: ' + [serie] + ' ' + [documento]" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_fecha" Text="" Visible="true" X="0" Y="60" Width="650" Height="20">
+      <Binding Property="Text" Member="fecha" Format="{0:dd/MM/yyyy}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_almacen" Text="" Visible="true" X="0" Y="80" Width="650" Height="20">
+      <Binding Property="Text" Member="almacen" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_razon_social" Text="" Visible="true" X="0" Y="100" Width="650" Height="20">
+      <Binding Property="Text" Member="razon_social" Format="" Parameter="" />
+    </Control>
+  </Control>
+  <Control Type="DetailBand" Name="Detail" Text="" Visible="true" X="0" Y="0" Width="0" Height="20">
+    <Control Type="XRLabel" Name="lb_codigo_producto" Text="" Visible="true" X="0" Y="0" Width="120" Height="20">
+      <Binding Property="Text" Member="codigo_producto" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_producto" Text="" Visible="true" X="120" Y="0" Width="250" Height="20">
+      <Binding Property="Text" Member="producto" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_cantidad" Text="" Visible="true" X="370" Y="0" Width="80" Height="20">
+      <Binding Property="Text" Member="cantidad" Format="" Parameter="" />
+    </Control>@DETALLE
+  </Control>@PIE
+</XtraReport>$$, '@TITULO', t.titulo), '@DETALLE', t.detalle), '@PIE', t.pie), 'S'
+FROM (SELECT c.idtipo, c.titulo, CASE WHEN c.costos THEN $$
+    <Control Type="XRLabel" Name="lb_pu_soles" Text="" Visible="true" X="450" Y="0" Width="100" Height="20">
+      <Binding Property="Text" Member="pu_soles" Format="{0:n2}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_total_soles" Text="" Visible="true" X="550" Y="0" Width="100" Height="20">
+      <Binding Property="Text" Member="total_soles" Format="{0:n2}" Parameter="" />
+    </Control>$$ ELSE '' END AS detalle, CASE WHEN c.costos THEN $$
+  <Control Type="ReportFooterBand" Name="ReportFooter" Text="" Visible="true" X="0" Y="0" Width="0" Height="60">
+    <Control Type="XRLabel" Name="" Text="Subtotal:" Visible="true" X="350" Y="0" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_importe_subtotal_soles" Text="" Visible="true" X="550" Y="0" Width="100" Height="20">
+      <Binding Property="Text" Member="importe_subtotal_soles" Format="{0:n2}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="IGV:" Visible="true" X="350" Y="20" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_importe_impuesto_soles" Text="" Visible="true" X="550" Y="20" Width="100" Height="20">
+      <Binding Property="Text" Member="importe_impuesto_soles" Format="{0:n2}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Total:" Visible="true" X="350" Y="40" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_importe_total_soles" Text="" Visible="true" X="550" Y="40" Width="100" Height="20">
+      <Binding Property="Text" Member="importe_total_soles" Format="{0:n2}" Parameter="" />
+    </Control>
+  </Control>$$ ELSE '' END AS pie
+      FROM (VALUES (5071, false, ''), (5037, false, ''), (5076, false, ''), (5038, false, ''),
+                   (5068, true, ' (costos)'), (5069, true, ' (costos)'), (5073, true, ' (costos)'), (5074, true, ' (costos)')) c(idtipo, costos, titulo)) t
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla p WHERE p.idtipo = t.idtipo);

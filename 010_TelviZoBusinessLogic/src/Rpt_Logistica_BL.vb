@@ -12,8 +12,9 @@ Public Class Rpt_Logistica_BL
     End Function
 
     Public Shared Function Listar_Parte() As DataSet
-        Return Reporte("Parte", "almacen botellas cajas cantidad codigo_producto codigo_referencia documento documento_factura documento_referencia empresa entregado fecha glosa " &
-                       "importe_subtotal_item importe_total importe_total_item item linea maquinaria moneda movimiento orden_compra partida porc_descuento precio_unitario producto " &
+        Return Reporte("Parte", "almacen botellas cajas cantidad codigo_producto codigo_referencia documento documento_factura documento_referencia empresa entregado fecha firma glosa " &
+                       "importe_descuento_global_dolares importe_descuento_global_soles importe_impuesto_dolares importe_impuesto_soles importe_subtotal_dolares " &
+                       "importe_subtotal_item importe_subtotal_soles importe_total importe_total_dolares importe_total_item importe_total_soles item linea maquinaria moneda movimiento orden_compra partida porc_descuento precio_unitario producto " &
                        "pu_dolares pu_soles razon_social recibido ruc ruc_auxiliar serie tipo_cambio total_dolares total_soles um usuario_referencia")
     End Function
 

@@ -252,4 +252,35 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
+    ''' <summary>A saved parte's Imprimir in ParteEdit (Partes de Salida) previews its lines with Cantidades, and with Costos their costs and the
+    ''' subtotal, IGV and total that the print writes on its last row: Listar_Parte declares them and db/80_plantillas.sql seeds both layouts.</summary>
+    <Fact>
+    Public Sub ParteGuardadoSeImprimeConCantidadesYCostos()
+        Dim parte = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 6, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now,
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Codigo_UniMed = "01", .Partida = "", .Cantidad = 2, .Precio_Unitario = 50, .Costo_Movimiento = 100},
+                                                          New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Codigo_UniMed = "01", .Partida = "", .Cantidad = 1, .Precio_Unitario = 100, .Costo_Movimiento = 100}})},
+            Nothing, Nothing, Nothing, Nothing)
+        Try
+            For Each caso In {(False, "Parte", "JEAN CLASICO NEGRO 32"), (True, "Parte (costos)", "236.00")}
+                Using pantalla As New ParteEdit With {.IdRegistro = parte, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 2}, t As New Timer With {.Interval = 200}
+                    AddHandler t.Tick, Sub()
+                                           For Each f In Application.OpenForms.OfType(Of ParteImprimir).ToList()
+                                               Ctl(f, "rgImpresion").EditValue = caso.Item1
+                                               f.Grabar()
+                                           Next
+                                       End Sub
+                    t.Start()
+                    pantalla.Show()
+                    pantalla.Imprimir("N")
+                    Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(v) v.Text = caso.Item2)
+                    Assert.Contains("JEAN CLASICO AZUL 30", vista.Controls.OfType(Of TextBox).Single().Text)
+                    Assert.Contains(caso.Item3, vista.Controls.OfType(Of TextBox).Single().Text)
+                    vista.Close()
+                End Using
+            Next
+        Finally
+            Kardex_BL.eliminar(parte)
+        End Try
+    End Sub
+
 End Class
