@@ -197,7 +197,7 @@ SELECT t.idtipo, 'PARTE', replace(replace(replace($$<?xml version="1.0" encoding
     </Control>@DETALLE
   </Control>@PIE
 </XtraReport>$$, '@TITULO', t.titulo), '@DETALLE', t.detalle), '@PIE', t.pie), 'S'
-FROM (SELECT c.idtipo, c.titulo, CASE WHEN c.costos THEN $$
+FROM (SELECT c.idtipo, CASE WHEN c.costos THEN ' (costos)' ELSE '' END AS titulo, CASE WHEN c.costos THEN $$
     <Control Type="XRLabel" Name="lb_pu_soles" Text="" Visible="true" X="450" Y="0" Width="100" Height="20">
       <Binding Property="Text" Member="pu_soles" Format="{0:n2}" Parameter="" />
     </Control>
@@ -218,6 +218,5 @@ FROM (SELECT c.idtipo, c.titulo, CASE WHEN c.costos THEN $$
       <Binding Property="Text" Member="importe_total_soles" Format="{0:n2}" Parameter="" />
     </Control>
   </Control>$$ ELSE '' END AS pie
-      FROM (VALUES (5071, false, ''), (5037, false, ''), (5076, false, ''), (5038, false, ''),
-                   (5068, true, ' (costos)'), (5069, true, ' (costos)'), (5073, true, ' (costos)'), (5074, true, ' (costos)')) c(idtipo, costos, titulo)) t
+      FROM (VALUES (5071, false), (5037, false), (5076, false), (5038, false), (5068, true), (5069, true), (5073, true), (5074, true)) c(idtipo, costos)) t
 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla p WHERE p.idtipo = t.idtipo);

@@ -146,7 +146,7 @@ Public Class PantallasDistribucionTests
                               pantalla.Show()
                               Ctl(pantalla, "cbMovimiento").EditValue = 41
                               Ctl(pantalla, "cboGeneral").Codigo = CStr(od)
-                              Ctl(pantalla, "busAuxiliar").Codigo = "15"   ' its recipient, after the OD (whose seller fills it)
+                              Ctl(pantalla, "busAuxiliar").Codigo = "15"   ' its recipient, after the OD (picking its seller clears it)
                               Ctl(pantalla, "txtObs").EditValue = glosa
                               Ctl(pantalla, "btnNuevo").PerformClick()
                               CallByName(pantalla, "Grabar", CallType.Method)
