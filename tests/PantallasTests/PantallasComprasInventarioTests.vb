@@ -283,4 +283,27 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
+    ''' <summary>Parte de Salida Directa > Generar Parte de Salida on an approved, received requirement of two lines (issue 89): ParteEdit loads
+    ''' their pending quantities, and Grabar saves the lines with the requirement's id and serves them (cantidad_atendida); saved again, it stays so.</summary>
+    <Fact>
+    Public Sub ParteDeSalidaDelRequerimientoCargaSusLineasYLasAtiende()
+        Dim req = Requerimiento_Kardex_BL.Nuevo(New Requerimiento_Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "RQ", .Numero_Serie = 1, .Area_Trabajo = "LOGISTICA",
+            .Detalles = New List(Of Requerimiento_Kardex_BE.DetalleBE)({New Requerimiento_Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 2},
+                                                                       New Requerimiento_Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Cantidad = 1}})})
+        Requerimiento_Kardex_BL.Aprueba(req, 0, "OK")
+        Requerimiento_Kardex_BL.Recepciona(req, 0, "OK")
+        Dim antes = Errores()
+        Using pantalla As New ParteEdit With {.IdRegistro = 0, .Codigo_Documento = "008", .IdRequerimiento = req}
+            pantalla.Show()
+            Dim filas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Cast(Of DataRow)
+            Assert.Equal({2D, 1D}, filas.Select(Function(f) CDec(f("cantidad"))))
+            Ctl(pantalla, "cbMovimiento").EditValue = 6
+            Confirmando(AddressOf pantalla.Grabar)
+            Confirmando(AddressOf pantalla.Grabar)   ' saved again, it reads the requirement's audit id from its lines
+            Assert.Empty(Errores().Except(antes))
+        End Using
+        Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM detalle_kardex WHERE idrequerimiento = @r", "@r", req)))
+        Assert.Equal(3D, CDec(Ejecutar("SELECT SUM(cantidad_atendida) FROM requerimiento_kardex_detalle WHERE idrequerimiento = @r", "@r", req)))
+    End Sub
+
 End Class
