@@ -174,7 +174,7 @@ Public Class Kardex_BL
                 l.Ejecutar("UPDATE kardex SET idkardex_destino = @i WHERE idkardex = @o", "@o", BE.IdKardex, "@i", BEMovInverso.IdKardex)
                 BE.Idkardex_destino = BEMovInverso.IdKardex
             End If
-            If BE_Req IsNot Nothing AndAlso BE_Req.IdRequerimiento > 0 Then Requerimiento_Kardex_BL.Atender(l, BE_Req.IdRequerimiento, BE)
+            If BE_Req IsNot Nothing AndAlso BE_Req.IdRequerimiento > 0 Then Requerimiento_Kardex_BL.Atender(l, BE_Req)
             For Each o In If(BE.Detalles, New List(Of Kardex_BE.DetalleBE)).Where(Function(d) d.IdOrden > 0).Select(Function(d) d.IdOrden).Distinct()
                 l.Ejecutar(AtencionOC, "@o", o)
                 l.Ejecutar(OrdenAtendida, "@o", o)

@@ -90,11 +90,13 @@ Public Class Requerimiento_Kardex_BL
         Next
     End Sub
 
-    ''' <summary>Adds what the warehouse document serves to the requirement's lines (called when the document is saved).</summary>
-    Friend Shared Sub Atender(l As Datos.Lote, IdRequerimiento As Integer, BE As Kardex_BE)
-        For Each d In If(BE.Detalles, New List(Of Kardex_BE.DetalleBE))
+    ''' <summary>Adds what the warehouse document serves to the requirement's lines (called when the document is saved): BE's lines,
+    ''' which its screen works out from the document's lines, each capped at what the requirement had pending.</summary>
+    Friend Shared Sub Atender(l As Datos.Lote, BE As Requerimiento_Kardex_BE)
+        Dim IdRequerimiento = BE.IdRequerimiento
+        For Each d In If(BE.Detalles, New List(Of Requerimiento_Kardex_BE.DetalleBE))
             l.Ejecutar("UPDATE requerimiento_kardex_detalle SET cantidad_atendida = cantidad_atendida + @c WHERE idrequerimiento = @r AND codigo_producto = @p",
-                       "@r", IdRequerimiento, "@p", d.Codigo_Producto, "@c", d.Cantidad)
+                       "@r", IdRequerimiento, "@p", d.Codigo_Producto, "@c", d.Cantidad_Atendida)
         Next
         l.Ejecutar("UPDATE requerimiento_kardex SET codigo_estado = CASE WHEN NOT EXISTS (SELECT 1 FROM requerimiento_kardex_detalle d WHERE d.idrequerimiento = @r " &
                    "AND d.cantidad_atendida < d.cantidad) THEN '15' ELSE '04' END WHERE idrequerimiento = @r", "@r", IdRequerimiento)

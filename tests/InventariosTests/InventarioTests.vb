@@ -93,6 +93,7 @@ Public Class InventarioTests
         Assert.True(Requerimiento_Kardex_BL.Aprueba(id, fila("idauditoria"), "OK"))
         Dim req = Requerimiento_Kardex_BL.Obtener_Cabecera(id)
         Assert.Equal("S", req.Flag_Aprobado)
+        req.Detalles(0).Cantidad_Atendida = 4   ' what the parte serves, as its screen works it out (Grabar_Requerimiento)
         Parte(a, False, p, 4, Now, 0, req)
         Dim det = Requerimiento_Kardex_BL.Listar_Todos_Detalles(id).Rows(0)
         Assert.Equal(4D, CDec(det("cantidad_atendida")))

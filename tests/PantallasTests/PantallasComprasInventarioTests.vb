@@ -283,27 +283,42 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
-    ''' <summary>Parte de Salida Directa > Generar Parte de Salida on an approved, received requirement of two lines (issue 89): ParteEdit loads
-    ''' their pending quantities, and Grabar saves the lines with the requirement's id and serves them (cantidad_atendida); saved again, it stays so.</summary>
+    ''' <summary>Parte de Salida Directa > Generar Parte de Salida on an approved, received requirement of two lines (issues 89, 92): ParteEdit loads
+    ''' their pending quantities, and Grabar saves the lines with the requirement's id and serves them (cantidad_atendida); saved again, it stays so.
+    ''' A second parte of the open line with a typed line of the served product serves only the open line.</summary>
     <Fact>
     Public Sub ParteDeSalidaDelRequerimientoCargaSusLineasYLasAtiende()
         Dim req = Requerimiento_Kardex_BL.Nuevo(New Requerimiento_Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "RQ", .Numero_Serie = 1, .Area_Trabajo = "LOGISTICA",
             .Detalles = New List(Of Requerimiento_Kardex_BE.DetalleBE)({New Requerimiento_Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 2},
-                                                                       New Requerimiento_Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Cantidad = 1}})})
+                                                                       New Requerimiento_Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Cantidad = 3}})})
         Requerimiento_Kardex_BL.Aprueba(req, 0, "OK")
         Requerimiento_Kardex_BL.Recepciona(req, 0, "OK")
         Dim antes = Errores()
         Using pantalla As New ParteEdit With {.IdRegistro = 0, .Codigo_Documento = "008", .IdRequerimiento = req}
             pantalla.Show()
-            Dim filas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Cast(Of DataRow)
-            Assert.Equal({2D, 1D}, filas.Select(Function(f) CDec(f("cantidad"))))
+            Dim filas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Cast(Of DataRow).ToList()
+            Assert.Equal({2D, 3D}, filas.Select(Function(f) CDec(f("cantidad"))))
+            filas(1)("cantidad") = 1
             Ctl(pantalla, "cbMovimiento").EditValue = 6
             Confirmando(AddressOf pantalla.Grabar)
             Confirmando(AddressOf pantalla.Grabar)   ' saved again, it reads the requirement's audit id from its lines
-            Assert.Empty(Errores().Except(antes))
         End Using
-        Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM detalle_kardex WHERE idrequerimiento = @r", "@r", req)))
-        Assert.Equal(3D, CDec(Ejecutar("SELECT SUM(cantidad_atendida) FROM requerimiento_kardex_detalle WHERE idrequerimiento = @r", "@r", req)))
+        Using pantalla As New ParteEdit With {.IdRegistro = 0, .Codigo_Documento = "008", .IdRequerimiento = req}
+            pantalla.Show()
+            Dim tabla = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)
+            Dim tecleada = tabla.NewRow()
+            tecleada.ItemArray = tabla.Rows(0).ItemArray
+            tecleada("codigo_producto") = "1000100001"
+            tecleada("cantidad") = 5
+            tecleada("idrequerimiento") = 0
+            tabla.Rows.Add(tecleada)
+            Ctl(pantalla, "cbMovimiento").EditValue = 6
+            Confirmando(AddressOf pantalla.Grabar)
+        End Using
+        Assert.Empty(Errores().Except(antes))
+        Assert.Equal(3, CInt(Ejecutar("SELECT COUNT(*) FROM detalle_kardex WHERE idrequerimiento = @r", "@r", req)))
+        Assert.Equal(5D, CDec(Ejecutar("SELECT SUM(cantidad_atendida) FROM requerimiento_kardex_detalle WHERE idrequerimiento = @r", "@r", req)))
+        Assert.Equal("15", Ejecutar("SELECT codigo_estado FROM requerimiento_kardex WHERE idrequerimiento = @r", "@r", req))
     End Sub
 
 End Class
