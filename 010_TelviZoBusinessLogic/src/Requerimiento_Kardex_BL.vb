@@ -99,7 +99,7 @@ Public Class Requerimiento_Kardex_BL
                        "@r", IdRequerimiento, "@p", d.Codigo_Producto, "@c", d.Cantidad_Atendida)
         Next
         l.Ejecutar("UPDATE requerimiento_kardex SET codigo_estado = CASE WHEN NOT EXISTS (SELECT 1 FROM requerimiento_kardex_detalle d WHERE d.idrequerimiento = @r " &
-                   "AND d.cantidad_atendida < d.cantidad) THEN '15' ELSE '04' END WHERE idrequerimiento = @r", "@r", IdRequerimiento)
+                   "AND d.cantidad_atendida < d.cantidad) THEN '15' ELSE '37' END WHERE idrequerimiento = @r", "@r", IdRequerimiento)
     End Sub
 
     Private Shared Function Estado(Id As Object, IdAuditoria As Object, Accion As String, Glosa As Object, Sets As String) As Boolean

@@ -283,6 +283,31 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
+    ''' <summary>A saved parte opened in ParteEdit (Editar) and saved again after its Fecha box is left untouched keeps its time (issue 95);
+    ''' a date typed in the box is saved.</summary>
+    <Fact>
+    Public Sub ParteGrabadoDeNuevoGuardaSuHoraOLaFechaTecleada()
+        Dim hora = Today.AddHours(9.5)
+        Dim parte = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 6, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Fecha = hora,
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Codigo_UniMed = "01", .Partida = "", .Cantidad = 2, .Precio_Unitario = 50, .Costo_Movimiento = 100}})},
+            Nothing, Nothing, Nothing, Nothing)
+        Try
+            For Each caso In {(False, hora), (True, hora.Date.AddDays(-1))}
+                Using pantalla As New ParteEdit With {.IdRegistro = parte, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 2}
+                    pantalla.Show()
+                    Dim fecha = Ctl(pantalla, "deFechaEmision")
+                    fecha.Focus()
+                    If caso.Item1 Then CType(fecha, Control).Controls.OfType(Of TextBox).Single().Text = caso.Item2.ToString("d")
+                    Ctl(pantalla, "GridControl1").Focus()   ' leaving the box commits its text
+                    Confirmando(AddressOf pantalla.Grabar)
+                End Using
+                Assert.Equal(caso.Item2, CDate(Ejecutar("SELECT fecha FROM kardex WHERE idkardex = @k", "@k", parte)))
+            Next
+        Finally
+            Kardex_BL.eliminar(parte)
+        End Try
+    End Sub
+
     ''' <summary>Parte de Salida Directa > Generar Parte de Salida on an approved, received requirement of two lines (issues 89, 92): ParteEdit loads
     ''' their pending quantities, and Grabar saves the lines with the requirement's id and serves them (cantidad_atendida); saved again, it stays so.
     ''' A second parte of the open line with a typed line of the served product serves only the open line.</summary>
@@ -303,6 +328,7 @@ Public Class PantallasComprasInventarioTests
             Confirmando(AddressOf pantalla.Grabar)
             Confirmando(AddressOf pantalla.Grabar)   ' saved again, it reads the requirement's audit id from its lines
         End Using
+        Assert.Equal("37", Ejecutar("SELECT codigo_estado FROM requerimiento_kardex WHERE idrequerimiento = @r", "@r", req))   ' PARCIAL ATENDIDO, which Cerrar closes
         Using pantalla As New ParteEdit With {.IdRegistro = 0, .Codigo_Documento = "008", .IdRequerimiento = req}
             pantalla.Show()
             Dim tabla = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)

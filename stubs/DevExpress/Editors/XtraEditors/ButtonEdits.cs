@@ -332,11 +332,13 @@ namespace DevExpress.XtraEditors
 
         protected override void InnerLostFocus() { if (!IsPopupOpen) Commit(); }
 
-        /// <summary>The typed text becomes EditValue (an empty text clears it); text that is no date shows the value again.</summary>
+        /// <summary>The typed text becomes EditValue (an empty text clears it); text that is no date shows the value again, and the
+        /// text shown for the value leaves it as it is (with its time).</summary>
         void Commit()
         {
             if (Box == null || Properties.ReadOnly) { UpdateDisplay(); return; }
             if (Box.Text.Trim().Length == 0) { if (EditValue != null && !(EditValue is DBNull)) EditValue = null; return; }
+            if (Box.Text == Shown(EditValue)) return;
             if (ParseText(Box.Text) is DateTime d) Push(d); else UpdateDisplay();
         }
 
@@ -360,12 +362,18 @@ namespace DevExpress.XtraEditors
         protected override void ShowValue(object value)
         {
             if (Box == null) return;
+            string t = Shown(value);
+            if (Box.Text != t) Box.Text = t;
+        }
+
+        string Shown(object value)
+        {
             string t = "";
             // A value equal to the null date (DateTime.MinValue unless set) shows empty, as an unset date does.
             if (value != null && !(value is DBNull) && !(value is DateTime n && n == Properties.NullDate))
                 try { t = Convert.ToDateTime(value, CultureInfo.CurrentCulture).ToString(FormatString, CultureInfo.CurrentCulture); }
                 catch (FormatException) { t = Convert.ToString(value, CultureInfo.CurrentCulture); }
-            if (Box.Text != t) Box.Text = t;
+            return t;
         }
 
         protected override object ParseText(string text)
