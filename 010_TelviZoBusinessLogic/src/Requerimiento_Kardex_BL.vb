@@ -1,4 +1,4 @@
-''' <summary>Warehouse requirements (requerimiento_kardex and its lines): raised by an area (state 03 pending), approved (25) or
+''' <summary>Warehouse requirements (requerimiento_kardex and its lines): raised by an area (state 03 pending; usuario_creacion, who may approve it), approved (25) or
 ''' rejected, served by warehouse documents (detalle_kardex.idrequerimiento adds to cantidad_atendida), received by the
 ''' requester (flag_recepcionado), closed (10) or annulled (05).</summary>
 Public Class Requerimiento_Kardex_BL
@@ -8,6 +8,7 @@ Public Class Requerimiento_Kardex_BL
         "a.nombre_solicitante, a.centro_costo, a.area_trabajo, a.idproyecto, pr.proyecto, a.obs, a.tipo_persona, a.idproveedor, a.idpersona_cliente, a.idtipo_transferencia, " &
         "a.flag_aprobado, a.obs_aprobado, a.flag_rechazado, a.obs_rechazado, a.flag_recepcionado, a.obs_recepcionado, a.obs_reenviado, a.idlocal_origen, a.idlocal_destino, " &
         "a.idalmacen_origen, a.idalmacen_destino, a.idinterface, a.idtipo_reposicion, a.codigo_estado, e.estado, a.idauditoria, " &
+        "(SELECT MIN(m.usuario) FROM auditoria_movimiento m WHERE m.idauditoria = a.idauditoria AND m.estado = 'CREACION') AS usuario_creacion, " &
         "(SELECT SUM(d.cantidad) FROM requerimiento_kardex_detalle d WHERE d.idrequerimiento = a.idrequerimiento) AS cantidad, " &
         "(SELECT SUM(d.cantidad_atendida) FROM requerimiento_kardex_detalle d WHERE d.idrequerimiento = a.idrequerimiento) AS cantidad_atendida " &
         "FROM requerimiento_kardex a LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN documento f ON f.codigo_documento = a.codigo_documento LEFT JOIN proyecto pr ON pr.idproyecto = a.idproyecto " &

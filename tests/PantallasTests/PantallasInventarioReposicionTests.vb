@@ -61,7 +61,8 @@ Public Class PantallasInventarioReposicionTests
         End Using
     End Sub
 
-    ''' <summary>Requerimientos de Telas - Suministros > Nuevo: the CD is offered as the origin, and a supplies requirement of two lines to the store saves.</summary>
+    ''' <summary>Requerimientos de Telas - Suministros > Nuevo: the CD is offered as the origin, and a supplies requirement of two lines to the store saves;
+''' only the user who created it approves it.</summary>
     <Fact>
     Public Sub RequerimientoDeSuministrosDesdeElCDSeGraba()
         Dim glosa = "AVIOS " & Now.Ticks
@@ -81,6 +82,40 @@ Public Class PantallasInventarioReposicionTests
                     End Sub)
         Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM requerimiento_kardex_detalle d JOIN requerimiento_kardex c ON c.idrequerimiento = d.idrequerimiento " &
                                       "WHERE c.obs = @g AND c.idlocal_origen = 1 AND c.idalmacen_origen = 511 AND c.idalmacen_destino = 2", "@g", glosa)))
+        ' Aprobar [F7] in its list: another user is refused, the user who created it approves it.
+        Dim Aprobado = Function() CStr(Ejecutar("SELECT COALESCE(flag_aprobado, 'N') FROM requerimiento_kardex WHERE obs = @g", "@g", glosa))
+        Dim usuario = System.Configuration.ConfigurationManager.AppSettings("usuario_id")
+        Dim Aprobar = Sub(quien As String)
+                          System.Configuration.ConfigurationManager.AppSettings.Set("usuario_id", quien)
+                          Using t As New Timer With {.Interval = 200}
+                              AddHandler t.Tick, Sub()
+                                                     For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                                         f.Aceptar(True)
+                                                     Next
+                                                     For Each f In Application.OpenForms.OfType(Of Motivo_Referencia).ToList()
+                                                         Ctl(f, "txtReferencia").EditValue = "CONFORME"
+                                                         f.Grabar()
+                                                     Next
+                                                 End Sub
+                              t.Start()
+                              General.TB_Estados = Estado_BL.Listar_Todos()
+                              Using pantalla As New Tran_Requerimiento_Kardex_TRF
+                                  pantalla.Show()
+                                  Dim vista = Ctl(pantalla, "GridView1")
+                                  Esperar(Function() vista.RowCount > 0 AndAlso Ctl(pantalla, "btnAprobar").Enabled)
+                                  vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CStr(vista.GetRowCellValue(i, "obs")) = glosa)
+                                  pantalla.Aprobar()
+                              End Using
+                          End Using
+                      End Sub
+        Try
+            Aprobar("VENTAS")
+            Assert.Equal("N", Aprobado())
+            Aprobar(usuario)
+            Assert.Equal("S", Aprobado())
+        Finally
+            System.Configuration.ConfigurationManager.AppSettings.Set("usuario_id", usuario)
+        End Try
     End Sub
 
     ''' <summary>A new transformation brings no service lines (an approved order's open service line stays out), and its exit document keeps the

@@ -16,6 +16,15 @@ Public Class ReportesPuntoVentaTests
         DocumentoVenta_BL.NuevoComercial(Venta.Nueva(50, Today, "0001", Venta.Pago("001", "01", 25), Venta.Pago("000", "01", -5), Venta.Pago("002", "01", 30)), Nothing, Nothing)
         Assert.Equal(efectivo + 20D, Importe("001"))
         Assert.Equal(visa + 30D, Importe("002"))
+        ' A wholesale invoice's collection (kept at the register and as the document's collection) counts once.
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
+            .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 70D,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
+            .Precio_Unitario = 70D, .Importe_Total = 70D}})}
+        Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Documento_Caja_BL.NuevoMovimiento(New Documento_Caja_BE With {.Codigo_Movimiento_Caja = doc.IdTransaccion, .Movimientos = New List(Of Documento_Caja_BE.MovimientoBE) From {
+            New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = "001", .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 40D, .Fecha = Today}}}, Nothing)
+        Assert.Equal(efectivo + 60D, Importe("001"))
     End Sub
 
     <Fact>

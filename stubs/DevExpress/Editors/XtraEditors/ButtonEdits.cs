@@ -327,7 +327,9 @@ namespace DevExpress.XtraEditors
 
         protected override void OnButtonClick(EditorButton button)
         {
-            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown) { if (IsPopupOpen) ClosePopup(); else ShowPopup(); }
+            // the arrow, or the first button shown (a designer's button of another kind opens the calendar too)
+            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown || button == Properties.Buttons.FirstOrDefault(b => b.Visible))
+            { if (IsPopupOpen) ClosePopup(); else ShowPopup(); }
         }
 
         protected override void InnerLostFocus() { if (!IsPopupOpen) Commit(); }
