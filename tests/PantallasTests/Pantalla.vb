@@ -23,12 +23,18 @@ Module Pantalla
         End Using
     End Function
 
-    ''' <summary>Runs the action answering Sí to every confirmation (Mensaje_Confirmacion) it opens.</summary>
-    Sub Confirmando(accion As Action)
+    ''' <summary>Runs the action answering Sí to every confirmation (Mensaje_Confirmacion) it opens; given a comment, it is typed and saved in
+    ''' every comment dialog (Motivo_Referencia) it opens too.</summary>
+    Sub Confirmando(accion As Action, Optional Comentario As String = Nothing)
         Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
                                    For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
                                        f.Aceptar(True)
+                                   Next
+                                   If Comentario Is Nothing Then Return
+                                   For Each f In Application.OpenForms.OfType(Of Motivo_Referencia).ToList()
+                                       Ctl(f, "txtReferencia").EditValue = Comentario
+                                       f.Grabar()
                                    Next
                                End Sub
             t.Start()

@@ -146,28 +146,18 @@ Public Class PantallasComprasInventarioTests
     Public Sub SolicitudSeApruebaConElComentarioEscrito()
         Dim id = Compra_Solicitud_BL.Nuevo(New Compra_Solicitud_BE With {.Fecha_Solicitud = Today, .Detalles = New List(Of Compra_Solicitud_BE.DetalleBE) From {
                                            New Compra_Solicitud_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad_Solicitada = 2, .IdAlmacen = 1}}}, Nothing)
-        Using t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub(s, e)
-                                   For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
-                                       f.Aceptar(True)
-                                   Next
-                                   For Each f In Application.OpenForms.OfType(Of Motivo_Referencia).ToList()
-                                       Ctl(f, "txtReferencia").EditValue = "CONFORME"
-                                       f.Grabar()
-                                   Next
-                               End Sub
-            t.Start()
-            General.TB_Estados = Estado_BL.Listar_Todos()
-            Using pantalla As New Tran_Solicitud
-                pantalla.Show()
-                Dim vista = Ctl(pantalla, "GridView1"), limite = Now.AddSeconds(30)
-                Do
-                    Application.DoEvents()
-                Loop Until (vista.RowCount > 0 AndAlso Ctl(pantalla, "btnNuevo").Enabled) OrElse Now > limite
-                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idsolicitud")) = id)
-                pantalla.Aprobar()
-            End Using
-        End Using
+        Confirmando(Sub()
+                        General.TB_Estados = Estado_BL.Listar_Todos()
+                        Using pantalla As New Tran_Solicitud
+                            pantalla.Show()
+                            Dim vista = Ctl(pantalla, "GridView1"), limite = Now.AddSeconds(30)
+                            Do
+                                Application.DoEvents()
+                            Loop Until (vista.RowCount > 0 AndAlso Ctl(pantalla, "btnNuevo").Enabled) OrElse Now > limite
+                            vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idsolicitud")) = id)
+                            pantalla.Aprobar()
+                        End Using
+                    End Sub, "CONFORME")
         Dim BE = Compra_Solicitud_BL.Obtener_Cabecera(id)
         Assert.Equal("S", BE.Flag_Aprobado)
         Assert.Equal("CONFORME", BE.Obs_Aprobado)

@@ -62,7 +62,7 @@ Public Class PantallasInventarioReposicionTests
     End Sub
 
     ''' <summary>Requerimientos de Telas - Suministros > Nuevo: the CD is offered as the origin, and a supplies requirement of two lines to the store saves;
-''' only the user who created it approves it.</summary>
+    ''' only the user who created it approves it.</summary>
     <Fact>
     Public Sub RequerimientoDeSuministrosDesdeElCDSeGraba()
         Dim glosa = "AVIOS " & Now.Ticks
@@ -87,26 +87,16 @@ Public Class PantallasInventarioReposicionTests
         Dim usuario = System.Configuration.ConfigurationManager.AppSettings("usuario_id")
         Dim Aprobar = Sub(quien As String)
                           System.Configuration.ConfigurationManager.AppSettings.Set("usuario_id", quien)
-                          Using t As New Timer With {.Interval = 200}
-                              AddHandler t.Tick, Sub()
-                                                     For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
-                                                         f.Aceptar(True)
-                                                     Next
-                                                     For Each f In Application.OpenForms.OfType(Of Motivo_Referencia).ToList()
-                                                         Ctl(f, "txtReferencia").EditValue = "CONFORME"
-                                                         f.Grabar()
-                                                     Next
-                                                 End Sub
-                              t.Start()
-                              General.TB_Estados = Estado_BL.Listar_Todos()
-                              Using pantalla As New Tran_Requerimiento_Kardex_TRF
-                                  pantalla.Show()
-                                  Dim vista = Ctl(pantalla, "GridView1")
-                                  Esperar(Function() vista.RowCount > 0 AndAlso Ctl(pantalla, "btnAprobar").Enabled)
-                                  vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CStr(vista.GetRowCellValue(i, "obs")) = glosa)
-                                  pantalla.Aprobar()
-                              End Using
-                          End Using
+                          General.TB_Estados = Estado_BL.Listar_Todos()
+                          Confirmando(Sub()
+                                          Using pantalla As New Tran_Requerimiento_Kardex_TRF
+                                              pantalla.Show()
+                                              Dim vista = Ctl(pantalla, "GridView1")
+                                              Esperar(Function() vista.RowCount > 0 AndAlso Ctl(pantalla, "btnAprobar").Enabled)
+                                              vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CStr(vista.GetRowCellValue(i, "obs")) = glosa)
+                                              pantalla.Aprobar()
+                                          End Using
+                                      End Sub, "CONFORME")
                       End Sub
         Try
             Aprobar("VENTAS")

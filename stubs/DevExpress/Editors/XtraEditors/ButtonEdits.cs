@@ -124,6 +124,14 @@ namespace DevExpress.XtraEditors
 
         protected virtual void BeforeDropDown() { }
 
+        /// <summary>The arrow, or the first button shown (ActionButtonIndex 0: a finder's glyph button, a date box's button of another kind), opens
+        /// the popup or closes it.</summary>
+        protected void TogglePopupOn(EditorButton button)
+        {
+            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown || button == Properties.Buttons.FirstOrDefault(b => b.Visible && ShowsButton(b)))
+            { if (IsPopupOpen) ClosePopup(); else ShowPopup(); }
+        }
+
         /// <summary>Mono's ToolStripDropDown.Close keeps the keyboard on the closed drop-down; its Dismiss, as a click outside, hands it back.</summary>
         static readonly System.Reflection.MethodInfo dismiss = typeof(ToolStrip).GetMethod("Dismiss",
             System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic, null, new[] { typeof(ToolStripDropDownCloseReason) }, null);
@@ -325,12 +333,7 @@ namespace DevExpress.XtraEditors
 
         protected override bool ShowsButton(EditorButton b) => true;
 
-        protected override void OnButtonClick(EditorButton button)
-        {
-            // the arrow, or the first button shown (a designer's button of another kind opens the calendar too)
-            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown || button == Properties.Buttons.FirstOrDefault(b => b.Visible))
-            { if (IsPopupOpen) ClosePopup(); else ShowPopup(); }
-        }
+        protected override void OnButtonClick(EditorButton button) => TogglePopupOn(button);
 
         protected override void InnerLostFocus() { if (!IsPopupOpen) Commit(); }
 
@@ -670,12 +673,7 @@ namespace DevExpress.XtraEditors
         /// <summary>The arrow added here gives way to the buttons a designer adds (one arrow, not two).</summary>
         protected override bool ShowsButton(EditorButton b) => b != ownButton || Properties.Buttons.Count == 1;
 
-        protected override void OnButtonClick(EditorButton button)
-        {
-            // the arrow, or the first button shown (ActionButtonIndex 0: a finder's glyph button opens its list)
-            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown || button == Properties.Buttons.FirstOrDefault(b => b.Visible && ShowsButton(b)))
-            { if (IsPopupOpen) ClosePopup(); else ShowPopup(); }
-        }
+        protected override void OnButtonClick(EditorButton button) => TogglePopupOn(button);
 
         protected virtual Control PopupContent => Properties.PopupControl;
 
