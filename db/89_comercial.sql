@@ -39,4 +39,6 @@ INSERT INTO mb_demo.persona_local (idpersona, secuencia, agencia, direccion, cod
 -- wholesale order (PedidosEdit) requires: with none it stopped at Dir. Entrega, and its lines found no list.
 INSERT INTO mb_demo.persona_local (idpersona, secuencia, agencia, direccion, departamento, provincia, distrito, zona, idagencia, idzona, ubigeo) VALUES
     (15, 1, 'CLIENTE DEMO SAN ISIDRO', 'AV. JAVIER PRADO 1234, SAN ISIDRO', 'LIMA', 'LIMA', 'SAN ISIDRO', 'LIMA SUR', '1', '2', '150131') ON CONFLICT DO NOTHING;
-INSERT INTO mb_demo.persona_canal (idpersona, idcanal, idlista, idprecio) SELECT 15, 1, 1, 2 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.persona_canal WHERE idpersona = 15);
+-- The other seeded customers (TORTEVEX S.A., 774, and CLIENTES VARIOS, 1) take theirs as it does.
+INSERT INTO mb_demo.persona_canal (idpersona, idcanal, idlista, idprecio) SELECT p.idpersona, 1, 1, 2 FROM (VALUES (15), (774), (1)) p (idpersona)
+    WHERE NOT EXISTS (SELECT 1 FROM mb_demo.persona_canal c WHERE c.idpersona = p.idpersona);

@@ -98,6 +98,9 @@ Public Class Documento_Caja_BL
                        "ROW_NUMBER() OVER (ORDER BY y.secuencia_movimiento), y.fecha, y.fecha, y.codigo_forma_pagoventa, y.codigo_moneda, y.importe_total, y.importe_mn, y.importe_me, y.tipo_cambio, " &
                        "'N', '01' FROM movimiento_caja_venta y WHERE y.idtransaccion = @id AND y.secuencia_movimiento > @sec AND y.codigo_forma_pagoventa <> '017'",
                        "@id", id, "@sec", BE.Movimientos(0).Secuencia_Movimiento - 1)
+            ' The register keeps each payment's importe_total in the document's currency, as the sale's own payments.
+            l.Ejecutar("UPDATE movimiento_caja_venta y SET importe_total = CASE WHEN d.codigo_moneda = '02' THEN y.importe_me ELSE y.importe_mn END FROM cabecera_documento d " &
+                       "WHERE d.idtransaccion = y.idtransaccion AND y.idtransaccion = @id AND y.secuencia_movimiento > @sec", "@id", id, "@sec", BE.Movimientos(0).Secuencia_Movimiento - 1)
             Saldar(l, id)
             If BE_Mov_CajaVenta IsNot Nothing AndAlso BE_Mov_CajaVenta.Grabar Then
                 l.Ejecutar("INSERT INTO movimiento_caja (codigo_banco, cuenta_banco, fecha, glosa, codigo_moneda, codigo_tipo_movimientocaja, codigo_movimiento_caja, tipo_cambio, " &
@@ -110,14 +113,12 @@ Public Class Documento_Caja_BL
         Return True
     End Function
 
-    ''' <summary>Cancels (12, on the day) the credit document whose payments (but the credit form 017), each in the document's currency at its
-    ''' exchange rate, reach its total; one not yet paid off stays pending (09). A wholesale document's (flag_pos 'N') payments are its collections
+    ''' <summary>Cancels (12, on the day) the credit document whose payments (but the credit form 017), each in the document's currency
+    ''' (the register's importe_total), reach its total; one not yet paid off stays pending (09). A wholesale document's (flag_pos 'N') payments are its collections
     ''' (movimiento_documento, not annulled: those of the receivables' Ver Cancelacion with the copies of these), as the receivables count them.</summary>
     Friend Shared Sub Saldar(l As Datos.Lote, id As Integer)
         l.Ejecutar("UPDATE cabecera_documento c SET importe_acuenta = p.pagado, codigo_estado = CASE WHEN p.pagado >= c.importe_total THEN '12' ELSE '09' END, " &
-                   "fecha_cancelacion = CASE WHEN p.pagado >= c.importe_total THEN CURRENT_TIMESTAMP END FROM (SELECT COALESCE(SUM(CASE " &
-                   "WHEN COALESCE(y.codigo_moneda, '01') = COALESCE(d.codigo_moneda, '01') THEN y.importe_total WHEN y.codigo_moneda = '02' THEN y.importe_total * y.tipo_cambio " &
-                   "ELSE y.importe_total / NULLIF(y.tipo_cambio, 0) END), 0) + (SELECT COALESCE(SUM(CASE WHEN d.codigo_moneda = '02' THEN m.importe_me ELSE m.importe_mn END), 0) " &
+                   "fecha_cancelacion = CASE WHEN p.pagado >= c.importe_total THEN CURRENT_TIMESTAMP END FROM (SELECT COALESCE(SUM(y.importe_total), 0) + (SELECT COALESCE(SUM(CASE WHEN d.codigo_moneda = '02' THEN m.importe_me ELSE m.importe_mn END), 0) " &
                    "FROM movimiento_documento m JOIN cabecera_documento d ON d.idtransaccion = m.idtransaccion WHERE m.idtransaccion = @id AND m.codigo_estado <> '05' AND d.flag_pos = 'N') AS pagado " &
                    "FROM movimiento_caja_venta y JOIN cabecera_documento d ON d.idtransaccion = y.idtransaccion " &
                    "WHERE y.idtransaccion = @id AND y.codigo_forma_pagoventa <> '017' AND d.flag_pos <> 'N') p WHERE c.idtransaccion = @id", "@id", id)

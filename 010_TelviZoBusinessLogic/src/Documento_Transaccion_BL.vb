@@ -427,9 +427,10 @@ Public Class Documento_Transaccion_BL
 
     Public Shared Function VentasFormasPago(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
         ' The change given back (code 000, VUELTO EFECTIVO, negative) is netted into cash; movements of no payment form (canje, compensation) are no payments.
-        ' A wholesale document's (flag_pos 'N') payments are its collections (movimiento_documento), the others' those of the register, as Saldar counts them.
+        ' A wholesale document's (flag_pos 'N') payments are its collections (movimiento_documento), the others' those of the register, as Saldar counts them;
+        ' each under its own currency at its soles value.
         Return Datos.Tabla("SELECT mv.codigo_forma_pagoventa, f.forma_pagoventa, mv.codigo_moneda, SUM(mv.n) AS cantidad, SUM(mv.importe) AS importe FROM (" &
-            "SELECT m.codigo_forma_pagoventa, c.codigo_moneda, m.importe, m.fecha, 1 AS n FROM movimiento_documento m JOIN cabecera_documento c ON c.idtransaccion = m.idtransaccion WHERE m.codigo_estado <> '05' AND c.flag_pos = 'N' " &
+            "SELECT m.codigo_forma_pagoventa, COALESCE(m.codigo_moneda, c.codigo_moneda) AS codigo_moneda, m.importe_mn AS importe, m.fecha, 1 AS n FROM movimiento_documento m JOIN cabecera_documento c ON c.idtransaccion = m.idtransaccion WHERE m.codigo_estado <> '05' AND c.flag_pos = 'N' " &
             "UNION ALL SELECT CASE m.codigo_forma_pagoventa WHEN '000' THEN '001' ELSE m.codigo_forma_pagoventa END, m.codigo_moneda, m.importe_total, m.fecha, CASE m.codigo_forma_pagoventa WHEN '000' THEN 0 ELSE 1 END " &
             "FROM movimiento_caja_venta m JOIN cabecera_documento c ON c.idtransaccion = m.idtransaccion WHERE c.codigo_estado <> '05' AND c.flag_pos <> 'N') mv JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = mv.codigo_forma_pagoventa " &
             "WHERE CAST(mv.fecha AS date) BETWEEN CAST(@ini AS date) AND CAST(@fin AS date) GROUP BY mv.codigo_forma_pagoventa, f.forma_pagoventa, mv.codigo_moneda " &

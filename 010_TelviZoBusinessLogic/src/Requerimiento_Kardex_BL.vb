@@ -7,7 +7,7 @@ Public Class Requerimiento_Kardex_BL
         "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha_requerimiento, a.fecha_entrega, a.idpersona, " &
         "a.nombre_solicitante, a.centro_costo, a.area_trabajo, a.idproyecto, pr.proyecto, a.obs, a.tipo_persona, a.idproveedor, a.idpersona_cliente, a.idtipo_transferencia, " &
         "a.flag_aprobado, a.obs_aprobado, a.flag_rechazado, a.obs_rechazado, a.flag_recepcionado, a.obs_recepcionado, a.obs_reenviado, a.idlocal_origen, a.idlocal_destino, " &
-        "a.idalmacen_origen, a.idalmacen_destino, a.idinterface, a.idtipo_reposicion, a.codigo_estado, e.estado, a.idauditoria, " &
+        "(SELECT l.local FROM reposicion_local l WHERE l.idlocal = a.idlocal_destino) AS local_destino, a.idalmacen_origen, a.idalmacen_destino, a.idinterface, a.idtipo_reposicion, a.codigo_estado, e.estado, a.idauditoria, " &
         "(SELECT MIN(m.usuario) FROM auditoria_movimiento m WHERE m.idauditoria = a.idauditoria AND m.estado = 'CREACION') AS usuario_creacion, " &
         "(SELECT SUM(d.cantidad) FROM requerimiento_kardex_detalle d WHERE d.idrequerimiento = a.idrequerimiento) AS cantidad, " &
         "(SELECT SUM(d.cantidad_atendida) FROM requerimiento_kardex_detalle d WHERE d.idrequerimiento = a.idrequerimiento) AS cantidad_atendida " &

@@ -6,7 +6,7 @@ Imports Mantenimientos.Win
 
 ''' <summary>Jobs of 006 screens that rest on the DevExpress stand-in (issue 27): a pick in a finder, the bar of a
 ''' designer that leaves its dock controls undocked, a grid's new-item row, a bound grid given new columns, a pivot's fields
-''' moved out of the filter area, a checked combo's ticks, a time column.</summary>
+''' moved out of the filter area, a checked combo's ticks, a time column, a quantity typed in the product picker.</summary>
 Public Class PantallasDevExpressTests
 
     Public Sub New()
@@ -325,6 +325,31 @@ Public Class PantallasDevExpressTests
             DirectCast(Ctl(pantalla, "btnRecepcionar"), BarItem).PerformClick()
         End Using
         Assert.Equal("S", Ejecutar("SELECT flag_recepcionado FROM compras_solicitud_cabecera WHERE idsolicitud = @i", "@i", id))
+    End Sub
+
+    ''' <summary>In the product picker a quantity typed in one row stays when another row is then ticked (that row takes 1), and Aceptar brings back both.</summary>
+    <Fact>
+    Public Sub ElSelectorDeProductosGuardaLaCantidadTecleadaAlMarcarOtraFila()
+        Using pantalla As New ProductosInvetarios With {.Idalmacen = 1, .Entrada_salida = "E"}
+            pantalla.Show()
+            Ctl(pantalla, "txtFlitro").EditValue = "10001000"
+            pantalla.Actualizar()
+            Esperar(Function() Ctl(pantalla, "gcProductos").DataSource IsNot Nothing)
+            Dim vista = DirectCast(Ctl(pantalla, "gvProductos"), GridView), celdas = Tabla(Ctl(pantalla, "gcProductos"))
+            Dim fila = Function(producto As String) Enumerable.Range(0, vista.RowCount).Single(Function(i) CStr(vista.GetRowCellValue(i, "codigo_producto")) = producto)
+            Dim celda = Function(producto As String, campo As String) celdas.Rows(fila(producto)).Cells(vista.VisibleColumns.IndexOf(vista.Columns(campo)))
+            ' 7 typed in the quantity of 1000100002, then a click on the check of 1000100001
+            celdas.CurrentCell = celda("1000100002", "cantidad")
+            celdas.BeginEdit(True)
+            celdas.EditingControl.Text = "7"
+            celdas.CurrentCell = celda("1000100001", "ok")
+            celdas.BeginEdit(True)
+            DirectCast(celdas.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+            GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(celdas, {New DataGridViewCellEventArgs(celdas.CurrentCell.ColumnIndex, celdas.CurrentCell.RowIndex)})
+            Application.DoEvents()
+            pantalla.Grabar()
+            Assert.Equal({"1000100001 1", "1000100002 7"}, pantalla.Filas.Select(Function(r) r("codigo_producto") & " " & CDec(r("cantidad")).ToString("0")).OrderBy(Function(x) x))
+        End Using
     End Sub
 
 End Class

@@ -187,6 +187,26 @@ Public Class PantallasFinanzasTests
         Assert.StartsWith("IN-", CStr(Documento_Transaccion_BL.Listar_Todos_Cabecera_Credito(Today, Today, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("comprobante_cobranza")))
     End Sub
 
+    ''' <summary>Contabilizar Ventas (318): an invoice collected in Facturación (299) in soles and in dollars is posted with a balanced collection voucher,
+    ''' the dollar payment debited at its soles value.</summary>
+    <Fact>
+    Public Sub CobranzaEnDolaresSeContabilizaASuValorEnSoles()
+        Dim doc = VentaAlCredito(450D)
+        ' What Tran_Cuentas_x_Cobrar_DetalleDoc.Grabar records: each payment at its own amount.
+        Dim Pago = Function(moneda As String, importe As Decimal) New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = "001", .Codigo_Moneda = moneda,
+            .Tipo_Cambio = 3.75D, .Importe_Total = importe, .Fecha = Today, .Flag_NC_Otro_Pos = "N"}
+        Documento_Caja_BL.NuevoMovimiento(New Documento_Caja_BE With {.Codigo_Movimiento_Caja = doc.IdTransaccion,
+            .Movimientos = New List(Of Documento_Caja_BE.MovimientoBE) From {Pago("01", 300D), Pago("02", 40D)}}, Nothing)
+        Using F As New ContabilizarVentas
+            F.Show()
+            F.actualizar_inicio() : F.actualizar_fin()
+            DirectCast(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion=" & doc.IdTransaccion)(0)("ok") = True
+            F.voucherInicio()
+        End Using
+        Dim id = Ejecutar("SELECT MAX(idvoucher_cobranza) FROM movimiento_documento WHERE idtransaccion = @t", "@t", doc.IdTransaccion)
+        Assert.Equal("D 150.00, D 300.00, H 450.00", Ejecutar("SELECT string_agg(dh || ' ' || importe_soles, ', ' ORDER BY dh, importe_soles) FROM voucher_detalle WHERE idvoucher = @v", "@v", id))
+    End Sub
+
     ''' <summary>A collection of Ver Cancelación (298) counts in Facturación (299): its list and screen offer what is left, a later collection there
     ''' keeps it, and the rest collected in 298 cancels the document (12), which leaves the list.</summary>
     <Fact>

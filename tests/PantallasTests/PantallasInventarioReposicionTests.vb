@@ -62,7 +62,7 @@ Public Class PantallasInventarioReposicionTests
     End Sub
 
     ''' <summary>Requerimientos de Telas - Suministros > Nuevo: the CD is offered as the origin, and a supplies requirement of two lines to the store saves;
-    ''' only the user who created it approves it.</summary>
+    ''' its list names the store it goes to, and only the user who created it approves it.</summary>
     <Fact>
     Public Sub RequerimientoDeSuministrosDesdeElCDSeGraba()
         Dim glosa = "AVIOS " & Now.Ticks
@@ -84,7 +84,7 @@ Public Class PantallasInventarioReposicionTests
                                       "WHERE c.obs = @g AND c.idlocal_origen = 1 AND c.idalmacen_origen = 511 AND c.idalmacen_destino = 2", "@g", glosa)))
         ' Aprobar [F7] in its list: another user is refused, the user who created it approves it.
         Dim Aprobado = Function() CStr(Ejecutar("SELECT COALESCE(flag_aprobado, 'N') FROM requerimiento_kardex WHERE obs = @g", "@g", glosa))
-        Dim usuario = System.Configuration.ConfigurationManager.AppSettings("usuario_id")
+        Dim usuario = System.Configuration.ConfigurationManager.AppSettings("usuario_id"), destino = ""
         Dim Aprobar = Sub(quien As String)
                           System.Configuration.ConfigurationManager.AppSettings.Set("usuario_id", quien)
                           General.TB_Estados = Estado_BL.Listar_Todos()
@@ -94,12 +94,14 @@ Public Class PantallasInventarioReposicionTests
                                               Dim vista = Ctl(pantalla, "GridView1")
                                               Esperar(Function() vista.RowCount > 0 AndAlso Ctl(pantalla, "btnAprobar").Enabled)
                                               vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CStr(vista.GetRowCellValue(i, "obs")) = glosa)
+                                              destino = CStr(vista.GetFocusedRowCellValue("local_destino"))
                                               pantalla.Aprobar()
                                           End Using
                                       End Sub, "CONFORME")
                       End Sub
         Try
             Aprobar("VENTAS")
+            Assert.Equal("TIENDA PRINCIPAL", destino)
             Assert.Equal("N", Aprobado())
             Aprobar(usuario)
             Assert.Equal("S", Aprobado())

@@ -5,14 +5,14 @@ Public Class ReportesPuntoVentaTests
         Entorno.Iniciar()
     End Sub
 
-    Private Shared Function Importe(ByVal Forma As String) As Decimal
-        Return CDec(If(Documento_Transaccion_BL.VentasFormasPago(Today, Today).Select("codigo_forma_pagoventa = '" & Forma & "'").Select(Function(r) r("importe")).FirstOrDefault(), 0D))
+    Private Shared Function Importe(ByVal Forma As String, Optional ByVal Moneda As String = "01") As Decimal
+        Return CDec(If(Documento_Transaccion_BL.VentasFormasPago(Today, Today).Select("codigo_forma_pagoventa = '" & Forma & "' AND codigo_moneda = '" & Moneda & "'").Select(Function(r) r("importe")).FirstOrDefault(), 0D))
     End Function
 
     <Fact>
     Public Sub Ventas_formas_pago_cuenta_los_pagos_de_la_caja()
         ' The change given back (000) is netted into cash.
-        Dim efectivo = Importe("001"), visa = Importe("002")
+        Dim efectivo = Importe("001"), visa = Importe("002"), dolares = Importe("001", "02")
         DocumentoVenta_BL.NuevoComercial(Venta.Nueva(50, Today, "0001", Venta.Pago("001", "01", 25), Venta.Pago("000", "01", -5), Venta.Pago("002", "01", 30)), Nothing, Nothing)
         Assert.Equal(efectivo + 20D, Importe("001"))
         Assert.Equal(visa + 30D, Importe("002"))
@@ -23,8 +23,11 @@ Public Class ReportesPuntoVentaTests
             .Precio_Unitario = 70D, .Importe_Total = 70D}})}
         Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
         Documento_Caja_BL.NuevoMovimiento(New Documento_Caja_BE With {.Codigo_Movimiento_Caja = doc.IdTransaccion, .Movimientos = New List(Of Documento_Caja_BE.MovimientoBE) From {
-            New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = "001", .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 40D, .Fecha = Today}}}, Nothing)
+            New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = "001", .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 40D, .Fecha = Today},
+            New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = "001", .Codigo_Moneda = "02", .Tipo_Cambio = 3.75D, .Importe_Total = 4D, .Fecha = Today}}}, Nothing)
         Assert.Equal(efectivo + 60D, Importe("001"))
+        ' one in dollars under its currency at its soles value
+        Assert.Equal(dolares + 15D, Importe("001", "02"))
     End Sub
 
     <Fact>

@@ -156,6 +156,7 @@ namespace DevExpress.XtraGrid
             Table.CellValuePushed += (s, e) =>
             {
                 if (sync > 0 || view == null || e.ColumnIndex >= columns.Count) return;
+                if (pendingCommit != null) { sync++; try { pendingCommit(); } finally { sync--; } } // the cell it closes is not pushed again
                 object old = view.GetRowCellValue(e.RowIndex, columns[e.ColumnIndex]);
                 if (Equals(e.Value, old) || (e.Value is string t && t == ColumnView.FormatValue(columns[e.ColumnIndex], old))) return;
                 Edit(e.RowIndex, columns[e.ColumnIndex], e.Value, true);
@@ -278,12 +279,15 @@ namespace DevExpress.XtraGrid
             if (later && Table.IsHandleCreated) Table.BeginInvoke(add); else add();
         }
 
-        /// <summary>The user moved off the edited row: it is posted once the table's own event is over, then the row moved to is focused.</summary>
+        /// <summary>The user moved off the edited row: it is posted once the table's own event is over, or before a cell of the row moved to takes a value, then the row moved to is focused.</summary>
         internal void CommitLater(ColumnView v, int rowHandle)
         {
-            Action commit = () => { if (v != view) return; v.CommitRow(); if (rowHandle >= 0) v.FocusedRowHandle = rowHandle; };
+            Action commit = null;
+            commit = () => { if (pendingCommit != commit) return; pendingCommit = null; if (v != view) return; v.CommitRow(); if (rowHandle >= 0) v.FocusedRowHandle = rowHandle; };
+            pendingCommit = commit;
             if (Table.IsHandleCreated) Table.BeginInvoke(commit); else commit();
         }
+        Action pendingCommit;
 
         static bool IsCheck(ColumnView v, GridColumn c) => (Nullable.GetUnderlyingType(v.GetColumnType(c)) ?? v.GetColumnType(c)) == typeof(bool);
 
