@@ -87,7 +87,7 @@ Public Class Documento_Caja_BL
         Dim id = If(BE.Codigo_Movimiento_Caja > 0, BE.Codigo_Movimiento_Caja, BE.Idtransaccion)
         If id = 0 OrElse BE.Movimientos Is Nothing OrElse BE.Movimientos.Count = 0 Then Return False
         Using l As New Datos.Lote()
-            Dim sec = CInt(l.Escalar("SELECT COALESCE(MAX(secuencia_movimiento), 0) FROM movimiento_caja_venta WHERE idtransaccion = @id", "@id", id))
+            Dim previos = CInt(l.Escalar("SELECT COALESCE(MAX(secuencia_movimiento), 0) FROM movimiento_caja_venta WHERE idtransaccion = @id", "@id", id)), sec = previos
             For Each m In BE.Movimientos
                 sec += 1 : m.Secuencia_Movimiento = sec
             Next
@@ -97,10 +97,10 @@ Public Class Documento_Caja_BL
                        "tipo_cambio, flag_contabilizado, codigo_estado) SELECT y.idtransaccion, (SELECT COALESCE(MAX(m.movimiento), 0) FROM movimiento_documento m WHERE m.idtransaccion = @id) + " &
                        "ROW_NUMBER() OVER (ORDER BY y.secuencia_movimiento), y.fecha, y.fecha, y.codigo_forma_pagoventa, y.codigo_moneda, y.importe_total, y.importe_mn, y.importe_me, y.tipo_cambio, " &
                        "'N', '01' FROM movimiento_caja_venta y WHERE y.idtransaccion = @id AND y.secuencia_movimiento > @sec AND y.codigo_forma_pagoventa <> '017'",
-                       "@id", id, "@sec", BE.Movimientos(0).Secuencia_Movimiento - 1)
+                       "@id", id, "@sec", previos)
             ' The register keeps each payment's importe_total in the document's currency, as the sale's own payments.
             l.Ejecutar("UPDATE movimiento_caja_venta y SET importe_total = CASE WHEN d.codigo_moneda = '02' THEN y.importe_me ELSE y.importe_mn END FROM cabecera_documento d " &
-                       "WHERE d.idtransaccion = y.idtransaccion AND y.idtransaccion = @id AND y.secuencia_movimiento > @sec", "@id", id, "@sec", BE.Movimientos(0).Secuencia_Movimiento - 1)
+                       "WHERE d.idtransaccion = y.idtransaccion AND y.idtransaccion = @id AND y.secuencia_movimiento > @sec", "@id", id, "@sec", previos)
             Saldar(l, id)
             If BE_Mov_CajaVenta IsNot Nothing AndAlso BE_Mov_CajaVenta.Grabar Then
                 l.Ejecutar("INSERT INTO movimiento_caja (codigo_banco, cuenta_banco, fecha, glosa, codigo_moneda, codigo_tipo_movimientocaja, codigo_movimiento_caja, tipo_cambio, " &
