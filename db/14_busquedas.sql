@@ -45,7 +45,7 @@ INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nomb
     (5060, 'idproyecto', 'proyecto', 'Proyectos', 'SELECT a.idproyecto, a.proyecto, a.centro_costo FROM proyecto a WHERE a.codigo_estado = ''01'''),
     (5062, 'idalmacen', 'almacen', 'Almacenes', 'SELECT a.idalmacen, a.almacen, a.codigo_almacen, a.abreviado, a.idsucursal FROM almacen a WHERE a.codigo_estado = ''01'''),
     (5063, 'codigo_producto', 'producto', 'Productos en almacén', 'SELECT a.codigo_producto, a.producto, a.codigo_unimed, COALESCE((SELECT SUM(s.saldo) FROM almacen_saldo s WHERE s.codigo_producto = a.codigo_producto), 0) AS stock FROM busqueda_producto a'),
-    (18, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT a.codigo_ubigeo_real AS codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01'''),
+    (18, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT a.codigo_ubigeo_real AS codigo_ubigeo, a.ubigeo, a.ubigeo AS ubicacion_geografica, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01'''),
     (5041, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT a.codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01'''),
     (5043, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT a.codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01'''),
     (5058, 'codigo_ubigeo', 'ubigeo', 'Ubigeos', 'SELECT COALESCE(NULLIF(a.codigo_ubigeo_real, ''''), CAST(a.codigo_ubigeo AS varchar(6))) AS codigo_ubigeo, a.ubigeo, a.codigo_ubigeo_real, a.codigo_pais, a.tipo_ubigeo FROM ubigeo a WHERE a.codigo_estado = ''01''')

@@ -53,7 +53,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.movimiento_caja_venta (
     codigo_ap varchar(30), codigo_banco varchar(10), cuenta_banco varchar(30), nc_documento varchar(30), nc_fecha timestamp, nc_saldo numeric(18,2) DEFAULT 0,
     nc_origen varchar(30), codigo_movimiento_caja_ref int DEFAULT 0, codigo_transaccion_ref int DEFAULT 0, flag_nc_otro_pos varchar(1) DEFAULT 'N',
     gift_card varchar(30), gift_saldo numeric(18,2) DEFAULT 0, gift_fecha timestamp, tarjeta_cuotas int DEFAULT 0, idvale int DEFAULT 0,
-    PRIMARY KEY (idtransaccion, secuencia_movimiento));
+    idvoucher_cobranza int DEFAULT 0, PRIMARY KEY (idtransaccion, secuencia_movimiento));
 CREATE TABLE IF NOT EXISTS mb_demo.movimiento_caja_venta_cuotas (
     idtransaccion int NOT NULL, secuencia_movimiento int NOT NULL, cuota int NOT NULL, fecha timestamp, glosa varchar(250), codigo_moneda varchar(2),
     tipo_cambio numeric(18,4) DEFAULT 0, importe numeric(18,2) DEFAULT 0, codigo_forma_pagoventa varchar(3), flag_cancelado varchar(1) DEFAULT 'N',

@@ -242,6 +242,10 @@ INSERT INTO mb_demo.cuenta_banco (codigo_banco, cuenta_banco, descripcion, codig
     ('01', '0001', 'CAJA 1 TIENDA DEMO', '01', 'S', 'N', 'S', 'N', '001', 'CAJA01', 'LPT1'),
     ('02', '193-0000001-0-01', 'BCP CTA CTE SOLES', '01', 'N', 'S', 'N', 'N', NULL, NULL, NULL),
     ('02', '193-0000002-1-02', 'BCP CTA CTE DOLARES', '02', 'N', 'S', 'N', 'N', NULL, NULL, NULL) ON CONFLICT DO NOTHING;
+-- The branch's deposit accounts (SucursalesEdit), where its registers' closings are deposited (CierreDeposito, CierreDepositoMasivo).
+INSERT INTO mb_demo.sucursal_cuenta_banco (idsucursal, secuencia, codigo_banco, cuenta_banco, codigo_moneda, cuenta, descripcion) VALUES
+    (1, 1, '02', '193-0000001-0-01', '01', '193-0000001-0-01', 'BCP CTA CTE SOLES'), (1, 2, '02', '193-0000002-1-02', '02', '193-0000002-1-02', 'BCP CTA CTE DOLARES')
+    ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.cuenta_banco_detalle (codigo_banco, cuenta_banco, idplancontable, cuenta, cuenta_me)
     SELECT b.codigo_banco, b.cuenta_banco, p.idplancontable, CASE WHEN b.codigo_banco IN ('000', '01') THEN '1011' WHEN b.codigo_moneda = '02' THEN '1042' ELSE '1041' END, '1042'
     FROM mb_demo.cuenta_banco b CROSS JOIN (SELECT DISTINCT idplancontable FROM mb_demo.plan_contable) p ON CONFLICT DO NOTHING;

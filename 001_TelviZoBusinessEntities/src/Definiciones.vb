@@ -367,7 +367,7 @@ Public Module Definiciones
     ''' Tipo de transferencia de un requerimiento (IdTipo_Transferencia).
     ''' </summary>
     Public Enum TipoTrasferencia As Integer
-        Local = 1
+        Local = 17
         Venta = 2
     End Enum
 

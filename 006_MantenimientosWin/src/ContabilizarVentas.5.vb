@@ -87,11 +87,22 @@ Partial Public Class ContabilizarVentas
                     rqme = "FACTURAS POR COBRAR DE EMPRESAS VINCULADAS ME"
                 Next
 
+                Dim importeTickets As Decimal = 0
+
+                ' importeTickets holds the "000" amounts with their sign flipped.
+                ' For example, cash 100.00 and one "000" row of -20.00 give
+                ' importeTickets 20.00 and Importe_Soles 80.00. At tipo_cambio
+                ' 3.50 the dollar amount is 28.5714 - 5.7143, which rounds to
+                ' 22.86. The full "000" total is taken off the first cash line
+                ' only, once.
+                For Each rowsTickets As DataRow In tb_detalle.Select("codigo_forma_pagoventa='000'")
+                    importeTickets += rowsTickets("importe_total") * (-1)
+                Next
                 For Each row As DataRow In tb_detalle.Rows
                     Dim arFilasReFormaPago As DataRow() = TBFormaPago.Select("codigo_forma_pagoventa='" & row("codigo_forma_pagoventa") & "'")
                     For Each rowP As DataRow In arFilasReFormaPago
                         ' Rows with payment method "000" get no debit line of their own; their
-                        ' amount is netted into the cash line.
+                        ' amount is netted into the first cash line.
                         If row("codigo_forma_pagoventa") = "000" Then
                         Else
                             If rowP("flag_efectivo") = "S" Then
@@ -135,21 +146,11 @@ Partial Public Class ContabilizarVentas
                                 BEVouDet.Tipo_Cambio = BEVou.Tipo_Cambio
                                 BEVouDet.Codigo_Moneda = BEVou.Codigo_Moneda
                                 BEVouDet.Moneda = BEVou.Moneda
-                                Dim importeTickets As Decimal = 0
-
-                                ' importeTickets holds the "000" amounts with their sign flipped.
-                                ' For example, cash 100.00 and one "000" row of -20.00 give
-                                ' importeTickets 20.00 and Importe_Soles 80.00. At tipo_cambio
-                                ' 3.50 the dollar amount is 28.5714 - 5.7143, which rounds to
-                                ' 22.86. The full "000" total is taken off every cash line, not
-                                ' shared between them.
-                                For Each rowsTickets As DataRow In tb_detalle.Select("codigo_forma_pagoventa='000'")
-                                    importeTickets += rowsTickets("importe_total") * (-1)
-                                Next
                                 ' Amounts are rounded to 2 decimals with midpoints away from zero:
                                 ' 0.125 becomes 0.13.
                                 BEVouDet.Importe_Soles = Math.Round((row("importe_total") - importeTickets), 2, MidpointRounding.AwayFromZero)
                                 BEVouDet.Importe_Dolares = Math.Round((row("importe_total") / rowBB("tipo_cambio")) - (importeTickets / rowBB("tipo_cambio")), 2, MidpointRounding.AwayFromZero)
+                                importeTickets = 0
                                 listadovoucher.Add(BEVouDet)
                             End If
                             ' A debit card flagged as a gift card is excluded here and handled

@@ -165,6 +165,14 @@ Public Class Principal
                 pantalla.TBFormaPagoVenta = New FormaPagoComercial_BL().Listar_Todos()
                 pantalla.TBLiquidaciones = New Liquidaciones_BL().traerProductosVigentes(ConfigurationManager.AppSettings("idsucursal"))
                 pantalla.TBPromociones = New MotorPromociones_BL().TraerCampaniasVigentes()
+            Case "CierreCaja"
+                ' As the tray's Editar gives it a listed closing: here the settings' register and today (the user may pick another day and Buscar).
+                pantalla.origenForm = 4
+                pantalla.fechaIni = Today
+                pantalla.IdEmpresa = ConfigurationManager.AppSettings("codigo_empresa")
+                pantalla.IdSucursal = ConfigurationManager.AppSettings("idsucursal")
+                pantalla.Codigo_Banco = ConfigurationManager.AppSettings("codigo_banco")
+                pantalla.Cuenta_Banco = ConfigurationManager.AppSettings("cuenta_banco")
             Case "InventarioEdit"
                 Return Elegir(pantalla, Busqueda.TomasInventario, True)
             Case "Tran_Cuentas_x_Cobrar_DetalleDoc"

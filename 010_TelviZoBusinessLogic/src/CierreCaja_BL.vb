@@ -45,12 +45,12 @@ Public Class CierreCaja_BL
     End Function
 
     ''' <summary>Deposits the closings of the rows (FECHA_CIERRE, IDEMPRESA, IDSUCURSAL, CODIGO_BANCO, CUENTA_BANCO and the deposit's data)
-    ''' together under a new deposit group.</summary>
+    ''' together under a new deposit group; of a list with the SELECCION check, the rows ticked ('SI').</summary>
     Public Shared Function NuevoMasivo(ByVal Tabla As DataTable) As Boolean
         If Tabla Is Nothing OrElse Tabla.Rows.Count = 0 Then Return False
         Using l As New Datos.Lote()
             Dim grupo = l.Escalar("SELECT COALESCE(MAX(idgrupodeposito), 0) + 1 FROM cierre_caja_deposito")
-            For Each r As DataRow In Tabla.Rows
+            For Each r As DataRow In If(Tabla.Columns.Contains("SELECCION"), Tabla.Select("SELECCION = 'SI'"), Tabla.Select())
                 Dim p As New List(Of Object)(Dia(r("FECHA_CIERRE"), r("IDEMPRESA"), r("IDSUCURSAL"), r("CODIGO_BANCO"), r("CUENTA_BANCO")))
                 p.AddRange({"@g", grupo})
                 For Each c In {"FECHA_DEPOSITO", "CODIGO_BANCO_SOLES", "CUENTA_BANCO_SOLES", "CODIGO_MONEDA_SOLES", "IMPORTE_SOLES", "NUMERO_OPERACION_SOLES",
@@ -99,9 +99,13 @@ Public Class CierreCaja_BL
         Return Datos.Tabla("SELECT IDCIERRE, FECHA_CIERRE, FECHA_DEPOSITO FROM cierre_caja_deposito WHERE IDGRUPODEPOSITO = @g ORDER BY FECHA_CIERRE", "@g", CInt(Val(If(IdGrupoDeposito, 0))))
     End Function
 
-    ''' <summary>The closing of the register's day, if any.</summary>
+    ''' <summary>The closing of the register's day, if any: a row for each currency of its deposit (soles, dollars) with its IMPORTE,
+    ''' NUMERO_OPERACION and LLAVE, the account as the deposit dialogs cut it (bank 0-2, account 4-6, currency 8-9; blank where none).</summary>
     Public Shared Function Existe(ByVal Fecha_Cierre As Object, ByVal IdEmpresa As Object, ByVal IdSucursal As Object, ByVal Codigo_Banco As Object, ByVal Cuenta_Banco As Object) As DataTable
-        Return Datos.Tabla(Columnas & DelDia, Dia(Fecha_Cierre, IdEmpresa, IdSucursal, Codigo_Banco, Cuenta_Banco))
+        Return Datos.Tabla(Columnas.Replace("SELECT A.IDCIERRE,", "SELECT RPAD(COALESCE(X.B, ''), 3) || '-' || RPAD(COALESCE(X.C, ''), 3) || '-' || RPAD(COALESCE(X.M, ''), 2) AS LLAVE, " &
+                           "X.IMPORTE, X.NUMERO_OPERACION, A.IDCIERRE,") & " CROSS JOIN LATERAL (VALUES (A.CODIGO_BANCO_SOLES, A.CUENTA_BANCO_SOLES, A.CODIGO_MONEDA_SOLES, A.IMPORTES_SOLES, " &
+                           "A.NUMERO_OPERACION_SOLES), (A.CODIGO_BANCO_DOLARES, A.CUENTA_BANCO_DOLARES, A.CODIGO_MONEDA_DOLARES, A.IMPORTES_DOLARES, A.NUMERO_OPERACION_DOLARES)) " &
+                           "X (B, C, M, IMPORTE, NUMERO_OPERACION)" & DelDia, Dia(Fecha_Cierre, IdEmpresa, IdSucursal, Codigo_Banco, Cuenta_Banco))
     End Function
 
     ''' <summary>The same lookup, read by the closing screen for its IDGRUPODEPOSITO and CODIGO_ESTADO.</summary>
@@ -115,20 +119,21 @@ Public Class CierreCaja_BL
                            "@d", CDate(Desde).Date, "@h", CDate(Hasta).Date)
     End Function
 
-    ''' <summary>The closings between the dates not yet deposited, with their cash to deposit; Filtro is given SQL over alias B.</summary>
+    ''' <summary>The closings between the dates not yet deposited, with their cash to deposit and SELECCION unticked ('NO', as the deposit's
+    ''' check column reads it); Filtro is given SQL over alias B.</summary>
     Public Shared Function Listar_Fechas_a_Depositar(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla("SELECT B.IDCIERRE, ROW_NUMBER() OVER (ORDER BY B.FECHA_CIERRE) AS IDSECUENCIA, false AS SELECCION, B.FECHA_CIERRE, B.IDEMPRESA, B.IDSUCURSAL, B.CODIGO_BANCO, B.CUENTA_BANCO, B.CODIGO_ESTADO, B.VENTA_EFECTIVO_SOLES AS IMPORTE_SOLES, " &
+        Return Datos.Tabla("SELECT B.IDCIERRE, ROW_NUMBER() OVER (ORDER BY B.FECHA_CIERRE) AS IDSECUENCIA, 'NO' AS SELECCION, B.FECHA_CIERRE, B.IDEMPRESA, B.IDSUCURSAL, B.CODIGO_BANCO, B.CUENTA_BANCO, B.CODIGO_ESTADO, B.VENTA_EFECTIVO_SOLES AS IMPORTE_SOLES, " &
                            "B.VENTA_EFECTIVO_DOLARES AS IMPORTE_DOLARES, B.FECHA_DEPOSITO, B.CODIGO_BANCO_SOLES, B.CUENTA_BANCO_SOLES, B.CODIGO_MONEDA_SOLES, B.NUMERO_OPERACION_SOLES, " &
                            "B.CODIGO_BANCO_DOLARES, B.CUENTA_BANCO_DOLARES, B.CODIGO_MONEDA_DOLARES, B.NUMERO_OPERACION_DOLARES FROM cierre_caja_deposito B " &
                            "WHERE B.IDGRUPODEPOSITO IS NULL AND B.FECHA_CIERRE BETWEEN @d AND @h" & Datos.Filtro(Filtro) & " ORDER BY B.FECHA_CIERRE",
                            "@d", CDate(Desde).Date, "@h", CDate(Hasta).Date)
     End Function
 
-    ''' <summary>True when, on the branch's day, some valid document's payments do not add up to its total (the closing is refused then).</summary>
+    ''' <summary>True when, on the branch's day, some valid register (POS) document's payments do not add up to its total (the closing is refused then).</summary>
     Public Shared Function Valida_Movimientos(ByVal IdSucursal As Integer, ByVal Fecha As Object) As Boolean
         Dim dia = CDate(Fecha).Date
         Return CInt(Datos.Escalar("SELECT COUNT(*) FROM cabecera_documento c WHERE c.idsucursal = @s AND c.fecha_documento >= @d AND c.fecha_documento < @h AND c.codigo_estado <> '05' " &
-                                  "AND c.flag_venta_credito <> 'S' AND ABS(c.importe_total - COALESCE((SELECT SUM(m.importe_total) FROM movimiento_caja_venta m " &
+                                  "AND c.flag_venta_credito <> 'S' AND c.flag_pos = 'S' AND ABS(c.importe_total - COALESCE((SELECT SUM(m.importe_total) FROM movimiento_caja_venta m " &
                                   "WHERE m.idtransaccion = c.idtransaccion), 0)) >= 0.01", "@s", IdSucursal, "@d", dia, "@h", dia.AddDays(1))) > 0
     End Function
 

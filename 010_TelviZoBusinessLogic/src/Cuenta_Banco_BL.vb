@@ -23,9 +23,12 @@ Public Class Cuenta_Banco_BL
         Return Datos.Tabla(Consulta & "1 = 1" & Datos.Filtro(Filtro) & " ORDER BY a.codigo_banco, a.cuenta_banco")
     End Function
 
-    ''' <summary>Active accounts of a branch; the filter is given SQL (e.g. " and IDSUCURSAL='1' and CODIGO_MONEDA='02'").</summary>
+    ''' <summary>The branch's deposit accounts (sucursal_cuenta_banco, given in SucursalesEdit); the filter is given SQL (e.g. " and IDSUCURSAL='1'
+    ''' and CODIGO_MONEDA='02'"). LLAVE is laid out as the deposit dialogs cut it: the bank (3), the account's place in the branch (3) and the
+    ''' currency (2), e.g. 002-001-01.</summary>
     Public Shared Function ListarCuentaBancoSucursal(ByVal Filtro As String) As DataTable
-        Return Lista_CB(Filtro)
+        Return Datos.Tabla("SELECT a.*, LPAD(a.codigo_banco, 3, '0') || '-' || LPAD(CAST(a.secuencia AS varchar(3)), 3, '0') || '-' || a.codigo_moneda AS LLAVE " &
+                           "FROM sucursal_cuenta_banco a WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY a.secuencia")
     End Function
 
     Public Shared Function Obtener(ByVal Codigo_Banco As Object, ByVal Cuenta_Banco As Object) As Cuenta_Banco_BE

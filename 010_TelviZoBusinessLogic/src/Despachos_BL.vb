@@ -9,7 +9,7 @@ Public Class Despachos_BL
     End Function
 
     Public Function traerDetallePorID(ByVal Codigo_Despacho As Object) As DataTable
-        Return Datos.Tabla("SELECT x.secuencia, x.codigo_producto, p.producto, x.cantidad, x.codigo_producto AS codigo_barras, x.tienda, x.idempresa, x.glosa_detalle " &
+        Return Datos.Tabla("SELECT x.secuencia, x.codigo_producto, p.producto, x.cantidad, p.codigo_barras, x.tienda, x.idempresa, x.glosa_detalle " &
                            "FROM despacho_detalle x LEFT JOIN producto p ON p.codigo_producto = x.codigo_producto WHERE x.codigo_despacho = @id ORDER BY x.secuencia",
                            "@id", Kardex_BL.Id(Codigo_Despacho))
     End Function

@@ -54,19 +54,21 @@ Public Class Documento_Transaccion_BL
     ''' <summary>Wholesale documents of the period (dates unset: all) with their balance; Filtro is given SQL over a (document),
     ''' b (persona), c (documento), f (forma_pago), j (orden_distribucion). The flags of the longer form keep only the documents
     ''' with a balance (Con_Saldo), without one (Cancelados) or all. With what posting the sales reads: flag_pos, flag_notacredito,
-    ''' porc_impuesto, the branch's centro_costo, idvoucher_cobranza, flag_periodo_cerrado (the sales book's period of the document is
+    ''' porc_impuesto, the branch's centro_costo, idvoucher_cobranza (of its collections, else of its register's payments) and its number
+    ''' (cobranza), flag_periodo_cerrado (the sales book's period of the document is
     ''' closed; no points are paid on these documents); ok is the unticked Boolean mark of the lists that pick documents. Pos lists the
     ''' POS sales too, as Reg. Doc. Ventas and Contabilizar Ventas do (they open and post them); the receivables leave it unset.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String, Optional ByVal FechaCorte As Object = Nothing,
                                                  Optional ByVal Cancelados As Boolean = False, Optional ByVal Con_Saldo As Boolean = False, Optional ByVal Todos As Boolean = False,
                                                  Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False, Optional ByVal Pos As Boolean = False) As DataTable
         Dim saldo = If(Con_Saldo, " WHERE a.saldo <> 0", If(Cancelados, " WHERE a.saldo = 0", ""))
-        Return Datos.Booleano(Datos.Tabla("SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, x.flag_percepcion, x.importe_percepcion, s.centro_costo, 0 AS puntos_aplicados, " &
-                           "COALESCE((SELECT MAX(y.idvoucher_cobranza) FROM movimiento_documento y WHERE y.idtransaccion = a.idtransaccion AND y.codigo_estado <> '05'), 0) AS idvoucher_cobranza, " &
+        Return Datos.Booleano(Datos.Tabla("SELECT a.*, (SELECT " & Voucher_BL.Comprobante & " FROM voucher v WHERE v.idvoucher = a.idvoucher_cobranza) AS cobranza FROM (SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, x.flag_percepcion, x.importe_percepcion, s.centro_costo, 0 AS puntos_aplicados, " &
+                           "COALESCE((SELECT MAX(y.idvoucher_cobranza) FROM movimiento_documento y WHERE y.idtransaccion = a.idtransaccion AND y.codigo_estado <> '05'), " &
+                           "(SELECT MAX(z.idvoucher_cobranza) FROM movimiento_caja_venta z WHERE z.idtransaccion = a.idtransaccion), 0) AS idvoucher_cobranza, " &
                            "COALESCE((SELECT k.flag_cerrado FROM libro_contable_cierre k JOIN libro_contable_detalle l ON l.codigo_libro = k.codigo_libro " &
                            "AND l.concepto = 'REGISTRO DE VENTAS' WHERE k.anio = EXTRACT(YEAR FROM a.fecha_documento) AND k.mes = EXTRACT(MONTH FROM a.fecha_documento) LIMIT 1), 'N') AS flag_periodo_cerrado FROM (" &
                            If(Pos, CarteraConPos, Cartera) & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & ") a " &
-                           "JOIN cabecera_documento x ON x.idtransaccion = a.idtransaccion LEFT JOIN m_sucursales s ON s.idsucursal = x.idsucursal ORDER BY a.fecha_documento DESC, a.idtransaccion DESC",
+                           "JOIN cabecera_documento x ON x.idtransaccion = a.idtransaccion LEFT JOIN m_sucursales s ON s.idsucursal = x.idsucursal) a ORDER BY a.fecha_documento DESC, a.idtransaccion DESC",
                            "@ini", FechaIni, "@fin", FechaFin), "ok")
     End Function
 
@@ -349,6 +351,8 @@ Public Class Documento_Transaccion_BL
     Public Shared Sub actualizaVoucherCobranza(ByVal IdTransaccion As Object, ByVal Secuencia As Object, ByVal IdVoucher As Object, ByVal Fecha As Object)
         Datos.Ejecutar("UPDATE movimiento_documento SET idvoucher_cobranza = @v, flag_contabilizado = 'S' WHERE idtransaccion = @id AND (movimiento = @s OR @s = 0)",
                        "@v", CInt(Val(If(IdVoucher, 0))), "@id", CInt(Val(If(IdTransaccion, 0))), "@s", CInt(Val(If(Secuencia, 0))))
+        ' A point-of-sale sale has no collections: its register's payments keep the voucher.
+        Datos.Ejecutar("UPDATE movimiento_caja_venta SET idvoucher_cobranza = @v WHERE idtransaccion = @id", "@v", CInt(Val(If(IdVoucher, 0))), "@id", CInt(Val(If(IdTransaccion, 0))))
     End Sub
 
     Public Shared Sub actualizaVoucherCobranzaCredito(ByVal IdTransaccion As Object, ByVal Movimiento As Object, ByVal IdVoucher As Object, ByVal Fecha_Cobranza As Object)

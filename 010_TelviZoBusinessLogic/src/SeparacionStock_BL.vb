@@ -23,7 +23,7 @@ Public Class SeparacionStock_BL
     ''' <summary>Separations of the dates (of BE's type when it has one).</summary>
     Public Shared Function Buscar_Cabecera(ByVal BE As SeparacionStock_BE, ByVal Desde As Object, ByVal Hasta As Object) As DataTable
         Return Datos.Tabla("SELECT a.codigo_estado AS CODIGO_ESTADO, a.idseparacion AS IDSEPARACION, a.fecha AS FECHA_EMISION, a.idseparacion_tipo AS IDSEPARACION_TIPO, " &
-            "t.separacion_tipo AS SEPARACION, a.glosa AS GLOSA, e.estado AS ESTADO, a.idorden AS IDORDEN, a.numero_orden AS NUMERO_ORDEN, a.idauditoria AS IDAUDITORIA " &
+            "t.separacion_tipo AS SEPARACION, a.glosa AS GLOSA, e.estado AS ESTADO, COALESCE(a.idorden, 0) AS IDORDEN, a.numero_orden AS NUMERO_ORDEN, a.idauditoria AS IDAUDITORIA " &
             "FROM separacion_stock a LEFT JOIN separacion_tipo t ON t.idseparacion_tipo = a.idseparacion_tipo LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
             "WHERE a.fecha >= @d AND a.fecha < @h AND (@t = 0 OR a.idseparacion_tipo = @t) ORDER BY a.fecha DESC, a.idseparacion DESC",
             "@d", Kardex_BL.Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Kardex_BL.Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1),
@@ -33,7 +33,7 @@ Public Class SeparacionStock_BL
     ''' <summary>Lines of the separations; Filtro is given SQL over the lines (alias b).</summary>
     Public Shared Function Buscar_Detalle(ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT b.idseparacion AS IDSEPARACION, b.idsecuencia AS IDSECUENCIA, b.codigo_producto AS CODIGO_PRODUCTO, p.producto AS PRODUCTO, " &
-            "b.cantidad AS CANTIDAD, '' AS OBSERVACION, b.cantidad AS CANTIDADTMP, a.idauditoria AS IDAUDITORIA FROM separacion_stock_detalle b " &
+            "b.cantidad AS CANTIDAD, '' AS OBSERVACION, b.cantidad AS CANTIDADTMP, a.idauditoria AS idauditoria FROM separacion_stock_detalle b " &
             "JOIN separacion_stock a ON a.idseparacion = b.idseparacion LEFT JOIN producto p ON p.codigo_producto = b.codigo_producto WHERE 1 = 1" & Datos.Filtro(Filtro) &
             " ORDER BY b.idseparacion, b.idsecuencia")
     End Function

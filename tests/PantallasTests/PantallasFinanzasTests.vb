@@ -1,4 +1,4 @@
-Imports System.Windows.Forms
+﻿Imports System.Windows.Forms
 Imports Mantenimientos.Win
 Imports TelviZo.BusinessLogic
 
@@ -205,6 +205,23 @@ Public Class PantallasFinanzasTests
         End Using
         Dim id = Ejecutar("SELECT MAX(idvoucher_cobranza) FROM movimiento_documento WHERE idtransaccion = @t", "@t", doc.IdTransaccion)
         Assert.Equal("D 150.00, D 300.00, H 450.00", Ejecutar("SELECT string_agg(dh || ' ' || importe_soles, ', ' ORDER BY dh, importe_soles) FROM voucher_detalle WHERE idvoucher = @v", "@v", id))
+    End Sub
+
+    ''' <summary>Contabilizar Ventas (318): a point-of-sale sale paid with dollars and soles in cash and given change posts a balanced collection voucher,
+    ''' whose number the list shows as Cobranza.</summary>
+    <Fact>
+    Public Sub VentaConVueltoSeContabilizaCuadrada()
+        Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(387.9D, Today, "0001", Venta.Pago("001", "02", 50D), Venta.Pago("001", "01", 210D), Venta.Pago("000", "01", -9.6D)), Nothing, Nothing)
+        Using F As New ContabilizarVentas
+            F.Show()
+            F.actualizar_inicio() : F.actualizar_fin()
+            DirectCast(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion=" & id)(0)("ok") = True
+            F.voucherInicio()
+        End Using
+        Dim fila = Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & id, Pos:=True).Rows(0)
+        Assert.Equal("D 387.90, H 387.90", Ejecutar("SELECT string_agg(dh || ' ' || s, ', ' ORDER BY dh) FROM (SELECT dh, SUM(importe_soles) AS s FROM voucher_detalle " &
+                                                    "WHERE idvoucher = @v GROUP BY dh) x", "@v", fila("idvoucher_cobranza")))
+        Assert.StartsWith(Ejecutar("SELECT codigo_libro FROM voucher WHERE idvoucher = @v", "@v", fila("idvoucher_cobranza")) & "-", CStr(fila("cobranza")))
     End Sub
 
     ''' <summary>A collection of Ver Cancelación (298) counts in Facturación (299): its list and screen offer what is left, a later collection there

@@ -62,7 +62,7 @@ Public Class PantallasInventarioReposicionTests
     End Sub
 
     ''' <summary>Requerimientos de Telas - Suministros > Nuevo: the CD is offered as the origin, and a supplies requirement of two lines to the store saves;
-    ''' its list names the store it goes to, and only the user who created it approves it.</summary>
+    ''' reopened it is still a transfer and saves again; its list names the store it goes to, and only the user who created it approves it.</summary>
     <Fact>
     Public Sub RequerimientoDeSuministrosDesdeElCDSeGraba()
         Dim glosa = "AVIOS " & Now.Ticks
@@ -76,12 +76,26 @@ Public Class PantallasInventarioReposicionTests
                             Ctl(pantalla, "cboLocalOrigen").Codigo = "1"
                             Ctl(pantalla, "cboLocalDestino").Codigo = "2"
                             Ctl(pantalla, "txtComentario").EditValue = glosa
+                            Ctl(pantalla, "rbTansf").Checked = True
                             Lineas(pantalla, 1, "1000100001", "1000100002")
                             pantalla.Grabar()
                         End Using
                     End Sub)
         Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM requerimiento_kardex_detalle d JOIN requerimiento_kardex c ON c.idrequerimiento = d.idrequerimiento " &
                                       "WHERE c.obs = @g AND c.idlocal_origen = 1 AND c.idalmacen_origen = 511 AND c.idalmacen_destino = 2", "@g", glosa)))
+        ' Editar [F2]: a transfer still, saved again with only its comment changed.
+        Dim id = CInt(Ejecutar("SELECT idrequerimiento FROM requerimiento_kardex WHERE obs = @g", "@g", glosa))
+        glosa &= " B"
+        Confirmando(Sub()
+                        Using pantalla As New Tran_Requerimiento_Kardex_Edit_TRF
+                            pantalla.Id_Registro = id
+                            pantalla.Show()
+                            Assert.True(Ctl(pantalla, "rbTansf").Checked)
+                            Ctl(pantalla, "txtComentario").EditValue = glosa
+                            pantalla.Grabar()
+                        End Using
+                    End Sub)
+        Assert.Equal(2, CInt(Ejecutar("SELECT idalmacen_destino FROM requerimiento_kardex WHERE obs = @g", "@g", glosa)))
         ' Aprobar [F7] in its list: another user is refused, the user who created it approves it.
         Dim Aprobado = Function() CStr(Ejecutar("SELECT COALESCE(flag_aprobado, 'N') FROM requerimiento_kardex WHERE obs = @g", "@g", glosa))
         Dim usuario = System.Configuration.ConfigurationManager.AppSettings("usuario_id"), destino = ""
@@ -336,6 +350,65 @@ Public Class PantallasInventarioReposicionTests
             End Try
         End Using
         Assert.Contains(">Local Origen<", IO.File.ReadAllText("C:/Torberio-ERP/TRF/Plantilla_Transferencias.xls"))
+    End Sub
+
+    ''' <summary>Separacion de Stock > Editar of a separation saved with no purchase order, two Agregar (a product each, picked in the product
+    ''' list they open) and Guardar: the separation keeps its line and the two added. Despachos: a dispatch reopened (PrepararDespachoEdit) gives
+    ''' its line's SKU as a new line has it, the barcode.</summary>
+    <Fact>
+    Public Sub SeparacionEditadaConDosAgregarSeGrabaYDespachoReabiertoDaElCodigoDeBarras()
+        Dim p = {Producto(), Producto(Now.AddMinutes(-1)), Producto(Now.AddMinutes(-1))}
+        Dim detalle = SeparacionStock_BL.Buscar_Detalle("b.idseparacion = 0")
+        Dim r = detalle.NewRow() : r("codigo_producto") = p(0) : r("cantidad") = 1 : detalle.Rows.Add(r)
+        Dim BE As New SeparacionStock_BE With {.IDSEPARACION_TIPO = 1, .GLOSA = "EDITAR I59"}
+        Assert.True(SeparacionStock_BL.Nuevo(BE, detalle))
+        Dim elegidos = 0, editado = False, fallo As Exception = Nothing
+        Using t As New Timer With {.Interval = 200}, t2 As New Timer With {.Interval = 200}   ' two: Mono does not tick a timer again while its Tick runs
+            ' the product list of each Agregar: the next product searched, ticked with 2 and accepted
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of ProductosInvetarios).Where(Function(x) x.Visible).ToList()
+                                       Dim tb = TryCast(Ctl(f, "gcProductos").DataSource, DataTable)
+                                       If tb Is Nothing OrElse tb.Select("codigo_producto = '" & p(elegidos + 1) & "'").Length = 0 Then
+                                           If CStr(Ctl(f, "txtFlitro").EditValue) <> p(elegidos + 1) Then Ctl(f, "txtFlitro").EditValue = p(elegidos + 1) : f.Actualizar()
+                                           Continue For
+                                       End If
+                                       tb.Select("codigo_producto = '" & p(elegidos + 1) & "'")(0)("ok") = True
+                                       tb.Select("codigo_producto = '" & p(elegidos + 1) & "'")(0)("cantidad") = 2D
+                                       elegidos += 1
+                                       f.Grabar()
+                                   Next
+                               End Sub
+            AddHandler t2.Tick, Sub()
+                                    For Each f In Application.OpenForms.OfType(Of SeparacionStock_Edit).Where(Function(x) x.Visible AndAlso Not editado).ToList()
+                                        editado = True
+                                        Try
+                                            Ctl(f, "btnAgregar").PerformClick()
+                                            Ctl(f, "btnAgregar").PerformClick()
+                                            Ctl(f, "btnGuardar").PerformClick()
+                                        Catch ex As Exception
+                                            fallo = ex
+                                        End Try
+                                        f.Close()
+                                    Next
+                                End Sub
+            t.Start() : t2.Start()
+            Using pantalla As New SeparacionStock
+                pantalla.Show()
+                Dim vista = Ctl(pantalla, "gvCabecera")
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "IDSEPARACION")) = BE.IDSEPARACION)
+                pantalla.editar()
+            End Using
+        End Using
+        Assert.Null(fallo)
+        Assert.Equal(String.Join(" ", p), Ejecutar("SELECT string_agg(codigo_producto, ' ' ORDER BY idsecuencia) FROM separacion_stock_detalle WHERE idseparacion = @s", "@s", BE.IDSEPARACION))
+        Dim despacho As New Despachos_BE With {.Fecha = Now, .Glosa = "REABRIR I59", .Detalles = New List(Of Despachos_BE.DetelleBE) From {
+            New Despachos_BE.DetelleBE With {.Codigo_producto = "1000100001", .Cantidad = 1}}}
+        Assert.True(New Despachos_BL().nuevo(despacho))
+        Using pantalla As New PrepararDespachoEdit With {.Iddespacho = despacho.Codigo_despacho}
+            pantalla.Show()
+            Assert.Equal("7750000000011", CStr(CType(Ctl(pantalla, "gcDespachos").DataSource, DataTable).Rows(0)("codigo_barras")))
+        End Using
+        Call New Despachos_BL().eliminar(despacho.Codigo_despacho)
     End Sub
 
 End Class

@@ -150,16 +150,19 @@ namespace DevExpress.XtraGrid
             {
                 if (view == null || e.ColumnIndex >= columns.Count) return;
                 object v = view.GetRowCellValue(e.RowIndex, columns[e.ColumnIndex]);
-                e.Value = Table.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn ? (v is DBNull ? null : v)
-                    : ColumnView.FormatValue(columns[e.ColumnIndex], v);
+                e.Value = !(Table.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) ? ColumnView.FormatValue(columns[e.ColumnIndex], v)
+                    : columns[e.ColumnIndex].ColumnEdit is RepositoryItemCheckEdit ce ? ce.GetCheckState(v) == CheckState.Checked : (v is DBNull ? null : v);
             };
             Table.CellValuePushed += (s, e) =>
             {
                 if (sync > 0 || view == null || e.ColumnIndex >= columns.Count) return;
                 if (pendingCommit != null) { sync++; try { pendingCommit(); } finally { sync--; } } // the cell it closes is not pushed again
-                object old = view.GetRowCellValue(e.RowIndex, columns[e.ColumnIndex]);
-                if (Equals(e.Value, old) || (e.Value is string t && t == ColumnView.FormatValue(columns[e.ColumnIndex], old))) return;
-                Edit(e.RowIndex, columns[e.ColumnIndex], e.Value, true);
+                object old = view.GetRowCellValue(e.RowIndex, columns[e.ColumnIndex]), value = e.Value;
+                // A check edit's tick stands for its ValueChecked / ValueUnchecked ("SI" / "NO").
+                if (Table.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn && columns[e.ColumnIndex].ColumnEdit is RepositoryItemCheckEdit ce)
+                    value = ce.GetValueByState(Equals(value, true) ? CheckState.Checked : CheckState.Unchecked);
+                if (Equals(value, old) || (value is string t && t == ColumnView.FormatValue(columns[e.ColumnIndex], old))) return;
+                Edit(e.RowIndex, columns[e.ColumnIndex], value, true);
             };
             Table.CellBeginEdit += (s, e) =>
             {
@@ -232,7 +235,7 @@ namespace DevExpress.XtraGrid
                 if (Table.IsCurrentCellInEditMode) Table.CancelEdit();
                 var now = v.VisibleColumns.ToList();
                 bool rebuilt = false;
-                // A Boolean column shows checkboxes: built again once the bound data tells a column's type.
+                // A Boolean column, or one edited with a check edit, shows checkboxes: built again once the bound data tells a column's type.
                 if (!now.SequenceEqual(columns) || Table.Columns.Count != now.Count
                     || now.Where((c, i) => IsCheck(v, c) != Table.Columns[i] is DataGridViewCheckBoxColumn).Any())
                 {
@@ -289,7 +292,7 @@ namespace DevExpress.XtraGrid
         }
         Action pendingCommit;
 
-        static bool IsCheck(ColumnView v, GridColumn c) => (Nullable.GetUnderlyingType(v.GetColumnType(c)) ?? v.GetColumnType(c)) == typeof(bool);
+        static bool IsCheck(ColumnView v, GridColumn c) => (Nullable.GetUnderlyingType(v.GetColumnType(c)) ?? v.GetColumnType(c)) == typeof(bool) || c.ColumnEdit is RepositoryItemCheckEdit;
 
         internal void FocusRow(ColumnView v, int rowHandle)
         {
