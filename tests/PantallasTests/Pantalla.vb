@@ -67,6 +67,15 @@ Module Pantalla
         Loop
     End Sub
 
+    ''' <summary>The user clicks the check of the cell: Mono toggles it in edit mode, and the click on its content posts the tick.</summary>
+    Sub Marcar(celda As DataGridViewCell)
+        Dim tabla = celda.DataGridView
+        tabla.CurrentCell = celda
+        tabla.BeginEdit(True)
+        DirectCast(tabla.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tabla, {New DataGridViewCellEventArgs(tabla.CurrentCell.ColumnIndex, tabla.CurrentCell.RowIndex)})
+    End Sub
+
     ''' <summary>Adds a line of the quantity for each product to the table of the screen's grid GridControl1, as its product picker would.</summary>
     Sub Lineas(pantalla As Form, cantidad As Decimal, ParamArray productos() As String)
         Dim tabla = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)

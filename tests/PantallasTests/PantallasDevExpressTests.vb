@@ -318,10 +318,7 @@ Public Class PantallasDevExpressTests
             Dim vista = DirectCast(Ctl(pantalla, "gvCabecera"), GridView), pendientes = Tabla(Ctl(pantalla, "gcCabecera"))
             Dim fila = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idsolicitud")) = id)
             ' the user ticks the request's check (Mono toggles it in edit mode) and then clicks the bar's Recepcionar
-            pendientes.CurrentCell = pendientes.Rows(fila).Cells(pendientes.Columns.OfType(Of DataGridViewCheckBoxColumn)().First().Index)
-            pendientes.BeginEdit(True)
-            DirectCast(pendientes.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
-            GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pendientes, {New DataGridViewCellEventArgs(pendientes.CurrentCell.ColumnIndex, fila)})
+            Marcar(pendientes.Rows(fila).Cells(pendientes.Columns.OfType(Of DataGridViewCheckBoxColumn)().First().Index))
             DirectCast(Ctl(pantalla, "btnRecepcionar"), BarItem).PerformClick()
         End Using
         Assert.Equal("S", Ejecutar("SELECT flag_recepcionado FROM compras_solicitud_cabecera WHERE idsolicitud = @i", "@i", id))
@@ -342,10 +339,7 @@ Public Class PantallasDevExpressTests
             celdas.CurrentCell = celda("1000100002", "cantidad")
             celdas.BeginEdit(True)
             celdas.EditingControl.Text = "7"
-            celdas.CurrentCell = celda("1000100001", "ok")
-            celdas.BeginEdit(True)
-            DirectCast(celdas.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
-            GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(celdas, {New DataGridViewCellEventArgs(celdas.CurrentCell.ColumnIndex, celdas.CurrentCell.RowIndex)})
+            Marcar(celda("1000100001", "ok"))
             Application.DoEvents()
             pantalla.Grabar()
             Assert.Equal({"1000100001 1", "1000100002 7"}, pantalla.Filas.Select(Function(r) r("codigo_producto") & " " & CDec(r("cantidad")).ToString("0")).OrderBy(Function(x) x))

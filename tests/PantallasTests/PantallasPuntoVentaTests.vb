@@ -739,10 +739,7 @@ Public Class PantallasPuntoVentaTests
                                            t.Stop()
                                            Dim filas = CType(Ctl(f, "gcDetalle"), Control).Controls.OfType(Of DataGridView)().Single()
                                            For i = 0 To 1   ' the user ticks the first two days
-                                               filas.CurrentCell = filas.Rows(i).Cells(filas.Columns.OfType(Of DataGridViewCheckBoxColumn)().First().Index)
-                                               filas.BeginEdit(True)
-                                               DirectCast(filas.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = True
-                                               GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(filas, {New DataGridViewCellEventArgs(filas.CurrentCell.ColumnIndex, i)})
+                                               Marcar(filas.Rows(i).Cells(filas.Columns.OfType(Of DataGridViewCheckBoxColumn)().First().Index))
                                                Application.DoEvents()
                                            Next
                                            Ctl(f, "txtTotalVentasSSNroOperacion").Text = "123"
