@@ -144,7 +144,7 @@ INSERT INTO mb_demo.estado (codigo_estado, estado, abreviado, id_color) VALUES
     ('05', 'ANULADO', 'ANU', -38294), ('06', 'PAGADO', 'PAG', -7278960), ('09', 'EMITIDO', 'EMI', -657956), ('10', 'CERRADO', 'CER', -5658199),
     ('15', 'COMPLETO', 'COM', -6632142), ('23', 'POR APROBAR', 'XAP', -1596), ('24', 'ENVIADO A SEDE', 'ENS', -4144960), ('25', 'APROBADO', 'APR', -5374161), ('26', 'CREADO', 'CRE', -1),
     ('13', 'POR COBRAR', 'XCO', -256), ('29', 'POR APROBAR', 'PXA', -10496), ('31', 'ATENDIDO Y ENVIADO', 'ATE', -3318692), ('32', 'ENVIADO PARCIAL', 'ENP', -1120086),
-    ('33', 'ENVIADO ATENDIDO', 'ENA', -7357297), ('43', 'DEPOSITADO', 'DEP', -5383962);
+    ('33', 'ENVIADO ATENDIDO', 'ENA', -7357297), ('43', 'POR DEPOSITAR', 'XDE', -5383962);
 
 INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, dh, codigo_tributario, flag_venta, flag_compra, flag_almacen, flag_serie, flag_notacredito,
     flag_fact_electronica, flag_pos, flag_retencion, flag_percepcion, flag_letraxcobrar, flag_rph, flag_honorarios) VALUES

@@ -132,6 +132,7 @@ Partial Public Class CierreCaja
             lbNoEfectivo_D.Text = ConfigurationManager.AppSettings("moneda_me") + " " + Format(0, "n")
 
             lbTotal_S.Text = "Total " + ConfigurationManager.AppSettings("moneda_mn")
+            tc_dia_cierre = ConfigurationManager.AppSettings("tipo_cambio_pos")
 
             deFechaInicio.EditValue = fechaIni
             deFechaFin.EditValue = fechaIni

@@ -49,6 +49,8 @@ Partial Public Class CierreCaja
         End If
 
         Dim dt_validar As New DataTable
+        IDGRUPODEPOSITO = ""
+        CODIGO_ESTADO = ""
         dt_validar = TelviZo.BusinessLogic.CierreCaja_BL.Existe2(Me.deFechaInicio.EditValue, CInt(IdEmpresa), CInt(IdSucursal), Codigo_Banco, Cuenta_Banco)
         For Each R As DataRow In dt_validar.Rows
             IDGRUPODEPOSITO = IIf(IsDBNull(R.Item("IDGRUPODEPOSITO")), "", R.Item("IDGRUPODEPOSITO"))
@@ -79,7 +81,7 @@ Partial Public Class CierreCaja
 
         ' Existe2's last row decides the path: no group and no state saves a new closing, a group
         ' in state "15" opens the deposit screen, and no group in state "43" only warns. Any other
-        ' pair does nothing. With no rows, earlier values of these fields are used.
+        ' pair does nothing. With no rows, both fields stay cleared, as they are before the lookup.
         If IDGRUPODEPOSITO = "" And CODIGO_ESTADO = "" Then
             Dep.CargarDatos()
             Dep.Grabar()

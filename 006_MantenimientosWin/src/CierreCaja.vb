@@ -72,7 +72,7 @@ Partial Public Class CierreCaja
     Dim Ancho As Integer = 40
     Dim Contador As Integer
     ''' <summary>
-    ''' This starts at 0 and keeps that value until something assigns it.
+    ''' This starts at 0 until CargarDatos gives it the register's rate (tipo_cambio_pos).
     ''' </summary>
     Dim tc_dia_cierre As Decimal = 0
 

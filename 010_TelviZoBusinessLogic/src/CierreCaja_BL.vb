@@ -45,7 +45,7 @@ Public Class CierreCaja_BL
     End Function
 
     ''' <summary>Deposits the closings of the rows (FECHA_CIERRE, IDEMPRESA, IDSUCURSAL, CODIGO_BANCO, CUENTA_BANCO and the deposit's data)
-    ''' together under a new deposit group; of a list with the SELECCION check, the rows ticked ('SI').</summary>
+    ''' together under a new deposit group, as deposited (15, the state the closing screen opens its deposit in); of a list with the SELECCION check, the rows ticked ('SI').</summary>
     Public Shared Function NuevoMasivo(ByVal Tabla As DataTable) As Boolean
         If Tabla Is Nothing OrElse Tabla.Rows.Count = 0 Then Return False
         Using l As New Datos.Lote()
@@ -57,7 +57,7 @@ Public Class CierreCaja_BL
                                "CODIGO_BANCO_DOLARES", "CUENTA_BANCO_DOLARES", "CODIGO_MONEDA_DOLARES", "IMPORTE_DOLARES", "NUMERO_OPERACION_DOLARES"}
                     p.AddRange({"@" & c, If(Tabla.Columns.Contains(c) AndAlso Not r.IsNull(c), r(c), Nothing)})
                 Next
-                If l.Ejecutar("UPDATE cierre_caja_deposito A SET idgrupodeposito = @g, codigo_estado = '43', fecha_deposito = COALESCE(@FECHA_DEPOSITO, CURRENT_TIMESTAMP), " &
+                If l.Ejecutar("UPDATE cierre_caja_deposito A SET idgrupodeposito = @g, codigo_estado = '15', fecha_deposito = COALESCE(@FECHA_DEPOSITO, CURRENT_TIMESTAMP), " &
                               "codigo_banco_soles = @CODIGO_BANCO_SOLES, cuenta_banco_soles = @CUENTA_BANCO_SOLES, codigo_moneda_soles = @CODIGO_MONEDA_SOLES, " &
                               "importes_soles = COALESCE(@IMPORTE_SOLES, 0), numero_operacion_soles = @NUMERO_OPERACION_SOLES, codigo_banco_dolares = @CODIGO_BANCO_DOLARES, " &
                               "cuenta_banco_dolares = @CUENTA_BANCO_DOLARES, codigo_moneda_dolares = @CODIGO_MONEDA_DOLARES, importes_dolares = COALESCE(@IMPORTE_DOLARES, 0), " &

@@ -4,13 +4,13 @@ Public Class ConsultasVentasCaja_BL
 
     Private Const Valido As String = " c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h"
 
-    ''' <summary>The register's takings between the dates per payment form (imp_s soles, imp_d dollars): the sales' payments, the cash
-    ''' movements under their closing codes (995 fondo, 996 ingresos, 997 salidas, 998 devoluciones) and the currency exchanges (999).</summary>
+    ''' <summary>The register's takings between the dates per payment form (imp_s soles, imp_d dollars): the sales' payments (the change given back, 000,
+    ''' netted into cash, 001), the cash movements under their closing codes (995 fondo, 996 ingresos, 997 salidas, 998 devoluciones) and the currency exchanges (999).</summary>
     Public Shared Function Listar_Cierre_Caja(ByVal Codigo_Banco As Object, ByVal Cuenta_Banco As Object, ByVal IdEmpresa As Object, ByVal IdSucursal As Object,
                                               ByVal Desde As Object, ByVal Hasta As Object) As DataTable
         Return Datos.Tabla("SELECT x.codigo_forma_pagoventa, COALESCE(f.forma_pagoventa, t.tipo_movimientocaja, 'CAMBIO DE MONEDA') AS forma_pagoventa, " &
             "SUM(x.imp_s) AS imp_s, SUM(x.imp_d) AS imp_d FROM (" &
-            "SELECT m.codigo_forma_pagoventa, CASE WHEN m.codigo_moneda = '02' THEN 0 ELSE m.importe_total END AS imp_s, CASE WHEN m.codigo_moneda = '02' THEN m.importe_me ELSE 0 END AS imp_d " &
+            "SELECT CASE m.codigo_forma_pagoventa WHEN '000' THEN '001' ELSE m.codigo_forma_pagoventa END AS codigo_forma_pagoventa, CASE WHEN m.codigo_moneda = '02' THEN 0 ELSE m.importe_total END AS imp_s, CASE WHEN m.codigo_moneda = '02' THEN m.importe_me ELSE 0 END AS imp_d " &
             "FROM movimiento_caja_venta m INNER JOIN cabecera_documento c ON c.idtransaccion = m.idtransaccion WHERE" & Valido &
             " AND c.codigo_banco = @b AND c.cuenta_banco = @c AND c.idempresa = @e AND c.idsucursal = @s " &
             "UNION ALL SELECT t.codigo_forma_pagoventa, CASE WHEN k.codigo_moneda = '02' THEN 0 ELSE k.importe END * CASE WHEN t.tipo = 'S' THEN -1 ELSE 1 END, " &
@@ -24,14 +24,14 @@ Public Class ConsultasVentasCaja_BL
             "@b", CStr(If(Codigo_Banco, "")), "@c", CStr(If(Cuenta_Banco, "")), "@e", CInt(Val(If(IdEmpresa, 0))), "@s", CInt(Val(If(IdSucursal, 0))), "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1))
     End Function
 
-    ''' <summary>The register's documents of a kind between the dates: Tipo "001" invoices, "002" receipts, "003" credit notes; Manual "S" the
+    ''' <summary>The register's (POS) documents of a kind between the dates: Tipo "001" invoices, "002" receipts, "003" credit notes; Manual "S" the
     ''' pre-printed ones, "N" the tickets; Anulados lists the voided ones instead; VentaPersonal only the staff sales.</summary>
     Public Shared Function Listar_Cierre_Caja_Documento(ByVal Tipo As String, ByVal Manual As String, ByVal Anulados As Boolean, ByVal VentaPersonal As Boolean,
                                                         ByVal Desde As Object, ByVal Hasta As Object) As DataTable
         Dim docs = Documentos(Tipo)
         Return Datos.Tabla("SELECT c.idtransaccion, c.codigo_movimiento_caja, c.codigo_documento, c.numero_serie, c.numero_documento, c.documento, c.fecha_documento, c.fecha_creacion, " &
             "c.idpersona, c.nombre, c.codigo_moneda, m.abreviado AS mon, c.importe_total, c.codigo_estado, c.usuario_creacion FROM cabecera_documento c LEFT JOIN moneda m ON m.codigo_moneda = c.codigo_moneda " &
-            "WHERE c.codigo_documento IN (@d1, @d2) AND c.flag_docmanual = @man AND c.fecha_documento >= @d AND c.fecha_documento < @h AND c.cuenta_banco = @cta " &
+            "WHERE c.codigo_documento IN (@d1, @d2) AND c.flag_docmanual = @man AND c.fecha_documento >= @d AND c.fecha_documento < @h AND c.cuenta_banco = @cta AND c.flag_pos = 'S' " &
             "AND (c.codigo_estado = '05') = @anul AND (@vp = false OR c.flag_venta_personal = 'S') ORDER BY c.numero_serie, c.numero_documento",
             "@d1", docs(0), "@d2", docs(1), "@man", If(Manual = "S", "S", "N"), "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@cta", ConfigurationManager.AppSettings("cuenta_banco"),
             "@anul", Anulados, "@vp", VentaPersonal)

@@ -687,14 +687,16 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM comodato_detalle WHERE idcomodato = @id AND cantidad = 3", "@id", id)))
     End Sub
 
-    ''' <summary>Cierre de Caja (its menu row) on a past day of the register's sales in soles and dollars and an uncollected wholesale credit invoice:
-    ''' the totals show, and Cerrar Deposito saves the closing with its lines on the branch's deposit accounts.</summary>
+    ''' <summary>Cierre de Caja (its menu row) on a past day of the register's sales in soles and dollars with change and an uncollected wholesale
+    ''' credit invoice billed on the register's account (as Facturar Guias does): the totals show the soles cash net of the change, Cerrar Deposito saves the closing with its lines on the branch's deposit
+    ''' accounts, pressed again it is pending, the ticket prints with the dollars at the register's rate, and the next day closes in the same window.</summary>
     <Fact>
     Public Sub Cierre_de_caja_con_factura_al_credito_se_graba_en_las_cuentas_de_la_sucursal()
         Dim dia = Today.AddDays(-New Random().Next(400, 30000))
-        TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(200, dia, "0001", Venta.Pago("001", "01", 100), Venta.Pago("001", "02", 20), Venta.Pago("002", "01", 25)), Nothing, Nothing)
+        TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(200, dia, "0001", Venta.Pago("001", "01", 110), Venta.Pago("000", "01", -10), Venta.Pago("001", "02", 20), Venta.Pago("002", "01", 25)), Nothing, Nothing)
+        TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(50, dia.AddDays(1), "0001", Venta.Pago("001", "01", 50)), Nothing, Nothing)
         TelviZo.BusinessLogic.Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = dia,
-            .Fecha_Vencimiento = dia.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 328.8D,
+            .Fecha_Vencimiento = dia.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 328.8D, .Codigo_Banco = "01", .Cuenta_Banco = "0001",
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE) From {New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
             .Precio_Unitario = 328.8D, .Importe_Total = 328.8D}}}, Nothing, Nothing, Nothing, Nothing, Nothing)
         Dim antes = Errores()
@@ -708,8 +710,18 @@ Public Class PantallasPuntoVentaTests
             Terminado(Ctl(cierre, "BackgroundWorker1"))
             Assert.Equal({"100.00", "20.00", "25.00"}, {Ctl(cierre, "txtEfectivo_S").Text, Ctl(cierre, "txtEfectivo_D").Text, Ctl(cierre, "txtVentasTarjetas").Text})
             DirectCast(Ctl(cierre, "btnCerrarDeposito"), DevExpress.XtraBars.BarItem).PerformClick()
+            DirectCast(Ctl(cierre, "btnCerrarDeposito"), DevExpress.XtraBars.BarItem).PerformClick()   ' again: Cierre con Deposito Pendiente
+            cierre.Imprimir_Ticket()
+            Terminado(Ctl(cierre, "BackgroundWorker2"))
+            Ctl(cierre, "deFechaInicio").EditValue = dia.AddDays(1)
+            cierre.Buscar()
+            Terminado(Ctl(cierre, "BackgroundWorker1"))
+            DirectCast(Ctl(cierre, "btnCerrarDeposito"), DevExpress.XtraBars.BarItem).PerformClick()
         End Using
         Assert.Empty(Errores().Except(antes))
+        Dim ticket = New DirectoryInfo(ConfigurationManager.AppSettings("ruta_impresion_pos")).GetFiles("*.txt").OrderBy(Function(f) f.LastWriteTime).Last()
+        Assert.Matches("Total en S/ +: +200\.00", File.ReadAllText(ticket.FullName))
+        Assert.Equal(50D, CDec(Ejecutar("SELECT venta_efectivo_soles FROM cierre_caja_deposito WHERE fecha_cierre = @d AND cuenta_banco = '0001'", "@d", dia.AddDays(1))))
         Assert.Equal("01 001 100.00 20.00 2", Ejecutar("SELECT a.codigo_moneda_soles || ' ' || a.cuenta_banco_soles || ' ' || a.venta_efectivo_soles || ' ' || " &
                                                    "a.venta_efectivo_dolares || ' ' || (SELECT COUNT(*) FROM cierre_caja_deposito_detalle d WHERE d.idcierre = a.idcierre) " &
                                                    "FROM cierre_caja_deposito a WHERE a.fecha_cierre = @d AND a.cuenta_banco = '0001'", "@d", dia))
@@ -722,7 +734,7 @@ Public Class PantallasPuntoVentaTests
         Dim dia = Today.AddDays(-New Random().Next(400, 30000))
         For Each d In {dia, dia.AddDays(1), dia.AddDays(2)}
             TelviZo.BusinessLogic.CierreCaja_BL.Nuevo(New CierreCaja_BE With {.FECHA_CIERRE = d, .FECHA_DEPOSITO = Now, .VENTA_EFECTIVO_SOLES = 100, .VENTA_EFECTIVO_DOLARES = 10,
-                                                     .IDEMPRESA = 1, .IDSUCURSAL = 1, .CODIGO_BANCO = "01", .CUENTA_BANCO = "0001", .CODIGO_ESTADO = "43", .USUARIO_CREACION = "ADMIN"}, Nothing, "")
+                                                     .IDEMPRESA = 1, .IDSUCURSAL = 1, .CODIGO_BANCO = "01", .CUENTA_BANCO = "0001", .CODIGO_ESTADO = "43", .OBSERVACION = "", .USUARIO_CREACION = "ADMIN"}, Nothing, "")
         Next
         Using principal As New Principal
             principal.Show()
@@ -732,7 +744,7 @@ Public Class PantallasPuntoVentaTests
             Ctl(bandeja, "deFechaFin").EditValue = dia.AddDays(2)
             bandeja.Buscar()
             Terminado(Ctl(bandeja, "BackgroundWorker1"))
-            Assert.Equal(3, CType(Ctl(bandeja, "GridControl1").DataSource, DataTable).Rows.Count)
+            Assert.Equal(Enumerable.Repeat("POR DEPOSITAR", 3), CType(Ctl(bandeja, "GridControl1").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("ESTADO"))))
             Using t As New Timer With {.Interval = 200}
                 AddHandler t.Tick, Sub()
                                        For Each f In Application.OpenForms.OfType(Of CierreDepositoMasivo).ToList()
@@ -750,9 +762,26 @@ Public Class PantallasPuntoVentaTests
                 t.Start()
                 DirectCast(Ctl(bandeja, "btnCerrarDeposito"), DevExpress.XtraBars.BarItem).PerformClick()
             End Using
+            Dim deposito As String = Nothing   ' the deposited day reopened in Cierre de Caja shows its deposit read-only
+            Dim cierre As CierreCaja = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "CierreCaja"))
+            Terminado(Ctl(cierre, "BackgroundWorker1"))
+            Ctl(cierre, "deFechaInicio").EditValue = dia
+            cierre.Buscar()
+            Terminado(Ctl(cierre, "BackgroundWorker1"))
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of CierreDeposito).Where(Function(x) x.Visible).ToList()
+                                           deposito = Ctl(f, "btnGrabar").Enabled & " " & Ctl(f, "txtTotalVentasSSNroOperacion").Text
+                                           f.Close()
+                                       Next
+                                   End Sub
+                t.Start()
+                DirectCast(Ctl(cierre, "btnCerrarDeposito"), DevExpress.XtraBars.BarItem).PerformClick()
+            End Using
+            Assert.Equal("False 123", deposito)
         End Using
         Assert.True(IsDBNull(Ejecutar("SELECT idgrupodeposito FROM cierre_caja_deposito WHERE fecha_cierre = @d AND cuenta_banco = '0001'", "@d", dia.AddDays(2))))
-        Assert.Equal("1 43 123 456 002-001-01", Ejecutar("SELECT COUNT(DISTINCT idgrupodeposito) || ' ' || MIN(codigo_estado) || ' ' || MIN(numero_operacion_soles) || ' ' || MIN(numero_operacion_dolares) || ' ' || " &
+        Assert.Equal("1 15 123 456 002-001-01", Ejecutar("SELECT COUNT(DISTINCT idgrupodeposito) || ' ' || MIN(codigo_estado) || ' ' || MIN(numero_operacion_soles) || ' ' || MIN(numero_operacion_dolares) || ' ' || " &
                                                    "MIN(codigo_banco_soles || '-' || cuenta_banco_soles || '-' || codigo_moneda_soles) FROM cierre_caja_deposito WHERE fecha_cierre IN (@d, @e) AND cuenta_banco = '0001'",
                                                    "@d", dia, "@e", dia.AddDays(1)))
     End Sub
