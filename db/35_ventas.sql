@@ -78,6 +78,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.autorizador_descuento (
 INSERT INTO mb_demo.autorizador_descuento (idautorizador, clave, nombre, porc_descuento_maximo) VALUES (1, 1234, 'SUPERVISOR DE TIENDA', 30) ON CONFLICT DO NOTHING;
 
 -- Payment forms: of purchases/credit (forma_pago, read by Varios_BL) and of the register (forma_pago_venta).
+-- A card's abreviado names its brand (VISA, MASTERCARD, DINERS, AMEX), by which Contabilizar Ventas picks the card's account in transit.
 CREATE TABLE IF NOT EXISTS mb_demo.forma_pago (
     codigo_forpag varchar(3) PRIMARY KEY, forma_pago varchar(100), nro_dias int DEFAULT 0, flag_pos varchar(1) DEFAULT 'N', codigo_estado varchar(2) DEFAULT '01', idauditoria int DEFAULT 0);
 INSERT INTO mb_demo.forma_pago (codigo_forpag, forma_pago, nro_dias, flag_pos) VALUES
@@ -90,8 +91,8 @@ CREATE TABLE IF NOT EXISTS mb_demo.forma_pago_venta (
     cuenta varchar(20), codigo_estado varchar(2) DEFAULT '01', idauditoria int DEFAULT 0);
 INSERT INTO mb_demo.forma_pago_venta (codigo_forma_pagoventa, forma_pagoventa, abreviado, flag_efectivo, flag_tarjeta_credito, flag_tarjeta_debito, flag_notacredito,
     flag_gift_card, flag_vale, flag_cheque, flag_pagocredito, flag_solicita_ap, cuenta) VALUES
-    ('001', 'EFECTIVO', 'EFE', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', '101101'), ('002', 'VISA', 'VIS', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'S', '121201'),
-    ('003', 'MASTERCARD', 'MC', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'S', '121202'), ('005', 'TARJETA DEBITO', 'DEB', 'N', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'S', '121203'),
+    ('001', 'EFECTIVO', 'EFE', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', '101101'), ('002', 'VISA', 'VISA', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'S', '121201'),
+    ('003', 'MASTERCARD', 'MASTERCARD', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'S', '121202'), ('005', 'TARJETA DEBITO', 'VISA DEBITO', 'N', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'S', '121203'),
     ('004', 'NOTA DE CREDITO', 'NC', 'N', 'N', 'N', 'S', 'N', 'N', 'N', 'N', 'N', '122101'), ('006', 'CHEQUE', 'CHQ', 'N', 'N', 'N', 'N', 'N', 'N', 'S', 'N', 'N', '101102'),
     ('011', 'GIFT CARD', 'GC', 'N', 'N', 'N', 'N', 'S', 'N', 'N', 'N', 'N', '496101'), ('012', 'VALE DE CONSUMO', 'VC', 'N', 'N', 'N', 'N', 'N', 'S', 'N', 'N', 'N', '659101'),
     ('017', 'CREDITO', 'CRE', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'S', 'N', '121101')

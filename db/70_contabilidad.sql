@@ -231,6 +231,20 @@ INSERT INTO mb_demo.cuenta_automatica_detalle (idcuentaauto, idplancontable, cue
     SELECT a.idcuentaauto, p.idplancontable, '1011' FROM mb_demo.cuenta_automatica a CROSS JOIN (SELECT DISTINCT idplancontable FROM mb_demo.plan_contable) p
     WHERE a.cuenta_automatica IN ('TICKETS EN SOLES', 'TICKETS EN DOLARES') ON CONFLICT DO NOTHING;
 
+-- The cards' accounts in transit, by the brand in the payment form's abreviado (ContabilizarVentas, ContabilizarVentasCredito).
+INSERT INTO mb_demo.plan_contable (idplancontable, anio, cuenta, descripcion, flag_ultimonivel, codigo_moneda)
+    SELECT y - 2019, y, c.cuenta, c.descripcion, 'S', '01' FROM generate_series(2020, 2030) AS y CROSS JOIN (VALUES ('1032', 'REMESAS EN TRANSITO VISA'),
+    ('1033', 'EFECTIVO EN TRANSITO MASTER CARD'), ('1034', 'REMESAS EN TRANSITO DINERS'), ('1035', 'EFECTIVO EN TRANSITO AMERICAN EXPRESS')) AS c(cuenta, descripcion) ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.cuenta_automatica (cuenta_automatica) SELECT c.n FROM (VALUES ('REMESAS EN TRANSITO-VISA MN'), ('REMESAS EN TRANSITO-VISA ME'),
+    ('EFECTIVO EN TRANSITO-MASTER CARD MN'), ('EFECTIVO EN TRANSITO-MASTER CARD ME'), ('REMESAS EN TRANSITO-DINERS MN'), ('REMESAS EN TRANSITO-DINERS ME'),
+    ('EFECTIVO EN TRANSITO-AMERICAN EXPRESS MN'), ('EFECTIVO EN TRANSITO-AMERICAN EXPRESS ME')) AS c(n)
+    WHERE NOT EXISTS (SELECT 1 FROM mb_demo.cuenta_automatica a WHERE a.cuenta_automatica = c.n);
+INSERT INTO mb_demo.cuenta_automatica_detalle (idcuentaauto, idplancontable, cuenta)
+    SELECT a.idcuentaauto, p.idplancontable, c.cuenta FROM mb_demo.cuenta_automatica a INNER JOIN (VALUES ('REMESAS EN TRANSITO-VISA MN', '1032'),
+    ('REMESAS EN TRANSITO-VISA ME', '1032'), ('EFECTIVO EN TRANSITO-MASTER CARD MN', '1033'), ('EFECTIVO EN TRANSITO-MASTER CARD ME', '1033'),
+    ('REMESAS EN TRANSITO-DINERS MN', '1034'), ('REMESAS EN TRANSITO-DINERS ME', '1034'), ('EFECTIVO EN TRANSITO-AMERICAN EXPRESS MN', '1035'),
+    ('EFECTIVO EN TRANSITO-AMERICAN EXPRESS ME', '1035')) AS c(n, cuenta) ON c.n = a.cuenta_automatica CROSS JOIN (SELECT DISTINCT idplancontable FROM mb_demo.plan_contable) p ON CONFLICT DO NOTHING;
+
 -- Compensations settle collections of sales documents too; the payables screens filter out blocked persons.
 ALTER TABLE mb_demo.movimiento_documento ADD COLUMN IF NOT EXISTS idcompensacion int DEFAULT 0;
 ALTER TABLE mb_demo.persona ADD COLUMN IF NOT EXISTS flag_bloqueo varchar(1) DEFAULT 'N';

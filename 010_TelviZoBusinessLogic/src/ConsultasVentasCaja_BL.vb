@@ -3,6 +3,8 @@
 Public Class ConsultasVentasCaja_BL
 
     Private Const Valido As String = " c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h"
+    ''' <summary>The register's (POS) documents only, as Listar_Cierre_Caja_Documento takes them: the settings' account (@cta).</summary>
+    Private Const DeCaja As String = " AND c.cuenta_banco = @cta AND c.flag_pos = 'S'"
 
     ''' <summary>The register's takings between the dates per payment form (imp_s soles, imp_d dollars): the sales' payments (the change given back, 000,
     ''' netted into cash, 001), the cash movements under their closing codes (995 fondo, 996 ingresos, 997 salidas, 998 devoluciones) and the currency exchanges (999).</summary>
@@ -41,7 +43,7 @@ Public Class ConsultasVentasCaja_BL
     Public Shared Function CierreCaja_DocEmitidos_Mejorado(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
         Return Datos.Tabla("SELECT c.codigo_documento, d.abreviado AS doc, c.numero_serie AS serie, MIN(c.numero_documento) AS ""Min"", MAX(c.numero_documento) AS ""Max"", " &
             "SUM(CASE WHEN c.codigo_estado = '05' THEN 0 ELSE c.importe_total END) AS imp, COUNT(*) AS cantidad FROM cabecera_documento c " &
-            "LEFT JOIN documento d ON d.codigo_documento = c.codigo_documento WHERE c.fecha_documento >= @d AND c.fecha_documento < @h AND c.cuenta_banco = @cta " &
+            "LEFT JOIN documento d ON d.codigo_documento = c.codigo_documento WHERE c.fecha_documento >= @d AND c.fecha_documento < @h" & DeCaja & " " &
             "GROUP BY c.codigo_documento, d.abreviado, c.numero_serie ORDER BY c.codigo_documento, c.numero_serie",
             "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@cta", ConfigurationManager.AppSettings("cuenta_banco"))
     End Function
@@ -50,25 +52,28 @@ Public Class ConsultasVentasCaja_BL
     Public Shared Function Listar_Cierre_Caja_Existencias(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
         Return Datos.Tabla("SELECT COALESCE(SUM(CASE WHEN c.flag_notacredito = 'S' THEN 0 ELSE l.cantidad END), 0) AS cant_vend, " &
             "COALESCE(SUM(CASE WHEN c.flag_notacredito = 'S' THEN l.cantidad ELSE 0 END), 0) AS cant_dev FROM detalle_documento l " &
-            "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion WHERE" & Valido, "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1))
+            "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion WHERE" & Valido & DeCaja, "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1),
+            "@cta", ConfigurationManager.AppSettings("cuenta_banco"))
     End Function
 
     ''' <summary>Credit notes between the dates paid back in cash.</summary>
     Public Shared Function Listar_Cierre_Caja_Devolucion_Dinero(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
         Return Datos.Tabla("SELECT c.idtransaccion, c.documento, c.fecha_creacion, m.abreviado AS mon, c.importe_total, c.usuario_creacion FROM cabecera_documento c " &
-            "LEFT JOIN moneda m ON m.codigo_moneda = c.codigo_moneda WHERE c.flag_notacredito = 'S' AND" & Valido &
+            "LEFT JOIN moneda m ON m.codigo_moneda = c.codigo_moneda WHERE c.flag_notacredito = 'S' AND" & Valido & DeCaja &
             " AND EXISTS (SELECT 1 FROM movimiento_caja_venta v WHERE v.idtransaccion = c.idtransaccion AND v.codigo_forma_pagoventa = '001') ORDER BY c.fecha_creacion",
-            "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1))
+            "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@cta", ConfigurationManager.AppSettings("cuenta_banco"))
     End Function
 
     ''' <summary>Lines sold between the dates below the list price (precio_unitario_real is the list price).</summary>
     Public Shared Function Listar_Cierre_Caja_Cambio_Precio(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
-        Return Datos.Tabla(Lineas & " AND l.precio_unitario_real > 0 AND l.precio_unitario <> l.precio_unitario_real ORDER BY c.documento", "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1))
+        Return Datos.Tabla(Lineas & DeCaja & " AND l.precio_unitario_real > 0 AND l.precio_unitario <> l.precio_unitario_real ORDER BY c.documento", "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1),
+                           "@cta", ConfigurationManager.AppSettings("cuenta_banco"))
     End Function
 
     ''' <summary>Lines sold between the dates with a discount, with its reason.</summary>
     Public Shared Function Listar_Cierre_Caja_Cambio_Descuento(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
-        Return Datos.Tabla(Lineas & " AND l.porcentaje_descuento > 0 ORDER BY c.documento", "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1))
+        Return Datos.Tabla(Lineas & DeCaja & " AND l.porcentaje_descuento > 0 ORDER BY c.documento", "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1),
+                           "@cta", ConfigurationManager.AppSettings("cuenta_banco"))
     End Function
 
     ''' <summary>The customer's (0: all) documents between the dates on the register, with the columns the statement screen formats and one

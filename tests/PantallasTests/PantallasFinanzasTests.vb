@@ -224,6 +224,30 @@ Public Class PantallasFinanzasTests
         Assert.StartsWith(Ejecutar("SELECT codigo_libro FROM voucher WHERE idvoucher = @v", "@v", fila("idvoucher_cobranza")) & "-", CStr(fila("cobranza")))
     End Sub
 
+    ''' <summary>Contabilizar Ventas (318, its menu row): point-of-sale sales paid VISA and cash, and MASTERCARD, post each card line on its card's
+    ''' account in transit (the automatic account the payment form's brand names), balanced.</summary>
+    <Fact>
+    Public Sub VentaConTarjetaSeContabilizaEnLaCuentaDeLaTarjeta()
+        Dim visa = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(150D, Today, "0001", Venta.Pago("002", "01", 100D), Venta.Pago("001", "01", 50D)), Nothing, Nothing)
+        Dim master = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(80D, Today, "0001", Venta.Pago("003", "01", 80D)), Nothing, Nothing)
+        Using principal As New Principal
+            principal.Show()
+            Dim F As ContabilizarVentas = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "ContabilizarVentas"))
+            Ctl(F, "btnBuscar").PerformClick()
+            Terminado(Ctl(F, "hiloDatos"))
+            For Each r As DataRow In CType(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion IN (" & visa & ", " & master & ")")
+                r("ok") = True
+            Next
+            Confirmando(Sub() DirectCast(Ctl(F, "btnContabilizar"), DevExpress.XtraBars.BarItem).PerformClick())
+            Terminado(Ctl(F, "hiloContabilizar"))
+            Terminado(Ctl(F, "hiloDatos"))   ' the list read again after posting
+        End Using
+        Dim Asiento = Function(id As Integer) CStr(Ejecutar("SELECT string_agg(v.dh || ' ' || v.cuenta || ' ' || v.importe_soles, ', ' ORDER BY v.dh, v.cuenta) FROM voucher_detalle v " &
+                                                            "WHERE v.idvoucher = (SELECT MAX(idvoucher_cobranza) FROM movimiento_caja_venta WHERE idtransaccion = @t)", "@t", id))
+        Assert.Equal("D 1031 50.00, D 1032 100.00, H 1212 150.00", Asiento(visa))
+        Assert.Equal("D 1033 80.00, H 1212 80.00", Asiento(master))
+    End Sub
+
     ''' <summary>A collection of Ver Cancelación (298) counts in Facturación (299): its list and screen offer what is left, a later collection there
     ''' keeps it, and the rest collected in 298 cancels the document (12), which leaves the list.</summary>
     <Fact>

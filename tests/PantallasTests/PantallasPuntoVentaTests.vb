@@ -689,7 +689,8 @@ Public Class PantallasPuntoVentaTests
 
     ''' <summary>Cierre de Caja (its menu row) on a past day of the register's sales in soles and dollars with change and an uncollected wholesale
     ''' credit invoice billed on the register's account (as Facturar Guias does): the totals show the soles cash net of the change, Cerrar Deposito saves the closing with its lines on the branch's deposit
-    ''' accounts, pressed again it is pending, the ticket prints with the dollars at the register's rate, and the next day closes in the same window.</summary>
+    ''' accounts, pressed again it is pending, the ticket prints with the dollars at the register's rate and the register's units, documents and discounts
+    ''' only (not the invoice's discounted line), and the next day closes in the same window.</summary>
     <Fact>
     Public Sub Cierre_de_caja_con_factura_al_credito_se_graba_en_las_cuentas_de_la_sucursal()
         Dim dia = Today.AddDays(-New Random().Next(400, 30000))
@@ -698,7 +699,7 @@ Public Class PantallasPuntoVentaTests
         TelviZo.BusinessLogic.Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = dia,
             .Fecha_Vencimiento = dia.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 328.8D, .Codigo_Banco = "01", .Cuenta_Banco = "0001",
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE) From {New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
-            .Precio_Unitario = 328.8D, .Importe_Total = 328.8D}}}, Nothing, Nothing, Nothing, Nothing, Nothing)
+            .Precio_Unitario = 328.8D, .Porc_Descuento = 10, .Importe_Total = 328.8D}}}, Nothing, Nothing, Nothing, Nothing, Nothing)
         Dim antes = Errores()
         Using principal As New Principal
             principal.Show()
@@ -720,7 +721,12 @@ Public Class PantallasPuntoVentaTests
         End Using
         Assert.Empty(Errores().Except(antes))
         Dim ticket = New DirectoryInfo(ConfigurationManager.AppSettings("ruta_impresion_pos")).GetFiles("*.txt").OrderBy(Function(f) f.LastWriteTime).Last()
-        Assert.Matches("Total en S/ +: +200\.00", File.ReadAllText(ticket.FullName))
+        Dim texto = File.ReadAllText(ticket.FullName)
+        Assert.Matches("Total en S/ +: +200\.00", texto)
+        Assert.Matches("UNID\. VENDIDAS +1\.00", texto)
+        Assert.Matches(" -{11}\r\n +200\.00\r\n", texto)   ' DOCUMENTOS EMITIDOS: the register's ticket only
+        Assert.DoesNotContain("328.80", texto)
+        Assert.DoesNotContain("APLICADO", texto)
         Assert.Equal(50D, CDec(Ejecutar("SELECT venta_efectivo_soles FROM cierre_caja_deposito WHERE fecha_cierre = @d AND cuenta_banco = '0001'", "@d", dia.AddDays(1))))
         Assert.Equal("01 001 100.00 20.00 2", Ejecutar("SELECT a.codigo_moneda_soles || ' ' || a.cuenta_banco_soles || ' ' || a.venta_efectivo_soles || ' ' || " &
                                                    "a.venta_efectivo_dolares || ' ' || (SELECT COUNT(*) FROM cierre_caja_deposito_detalle d WHERE d.idcierre = a.idcierre) " &
