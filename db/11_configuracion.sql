@@ -149,10 +149,10 @@ INSERT INTO mb_demo.estado (codigo_estado, estado, abreviado, id_color) VALUES
 INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, dh, codigo_tributario, flag_venta, flag_compra, flag_almacen, flag_serie, flag_notacredito,
     flag_fact_electronica, flag_pos, flag_retencion, flag_percepcion, flag_letraxcobrar, flag_rph, flag_honorarios) VALUES
     ('001', 'FACTURA', 'FAC', 'D', '01', 'S', 'S', 'N', 'S', 'N', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
-    ('002', 'RECIBO POR HONORARIOS', 'RH', 'H', '02', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'S', 'S'),
-    ('003', 'BOLETA DE VENTA', 'BOL', 'D', '03', 'S', 'S', 'N', 'S', 'N', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
+    ('002', 'BOLETA DE VENTA', 'BOL', 'D', '03', 'S', 'S', 'N', 'S', 'N', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
+    ('003', 'NOTA DE CREDITO', 'NC', 'H', '07', 'S', 'S', 'N', 'S', 'S', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
     ('005', 'GUIA DE REMISION', 'GR', 'D', '09', 'N', 'N', 'S', 'S', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N'),
-    ('007', 'NOTA DE CREDITO', 'NC', 'H', '07', 'S', 'S', 'N', 'S', 'S', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
+    ('007', 'PARTE DE ENTRADA', 'PE', 'D', '00', 'N', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N'),
     ('008', 'NOTA DE DEBITO', 'ND', 'D', '08', 'S', 'S', 'N', 'S', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N'),
     ('020', 'COMPROBANTE DE RETENCION', 'RET', 'H', '20', 'N', 'N', 'N', 'S', 'N', 'S', 'N', 'S', 'N', 'N', 'N', 'N'),
     ('040', 'COMPROBANTE DE PERCEPCION', 'PER', 'D', '40', 'N', 'N', 'N', 'S', 'N', 'S', 'N', 'N', 'S', 'N', 'N', 'N'),
@@ -160,16 +160,17 @@ INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, dh, codig
     ('035', 'LETRA POR COBRAR', 'LET', 'D', '00', 'N', 'N', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'S', 'N', 'N'),
     ('067', 'FACTURA ELECTRONICA', 'FVE', 'D', '01', 'S', 'N', 'N', 'S', 'N', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
     ('068', 'BOLETA DE VENTA ELECTRONICA', 'BVE', 'D', '03', 'S', 'N', 'N', 'S', 'N', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
-    ('069', 'NOTA DE CREDITO ELECTRONICA', 'NCE', 'H', '07', 'S', 'N', 'N', 'S', 'S', 'S', 'S', 'N', 'N', 'N', 'N', 'N');
+    ('069', 'NOTA DE CREDITO ELECTRONICA', 'NCE', 'H', '07', 'S', 'N', 'N', 'S', 'S', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
+    ('030', 'RECIBO POR HONORARIOS', 'RH', 'H', '02', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'S', 'S');
 
 INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, abreviado, flag_predeterminado) VALUES
     ('005', '01', 'VENTA', 'VTA', 'S'), ('005', '04', 'TRASLADO ENTRE ESTABLECIMIENTOS', 'TRA', 'N'),
-    ('007', '01', 'ANULACION DE LA OPERACION', 'ANU', 'S'), ('007', '07', 'DEVOLUCION POR ITEM', 'DEV', 'N'),
+    ('003', '01', 'ANULACION DE LA OPERACION', 'ANU', 'S'), ('003', '07', 'DEVOLUCION POR ITEM', 'DEV', 'N'),
     ('069', '01', 'ANULACION DE LA OPERACION', 'ANU', 'S'), ('069', '07', 'DEVOLUCION POR ITEM', 'DEV', 'N');
 
 INSERT INTO mb_demo.documento_serie (codigo_documento, numero_serie, serie, idsucursal, idempresa, numero_actual, numero_items, abreviado, flag_predeterminado, tipo_impresion) VALUES
-    ('001', 1, 'F001', 1, 1, 0, 30, 'FAC', 'S', 'A4'), ('003', 1, 'B001', 1, 1, 0, 30, 'BOL', 'S', 'A4'),
-    ('005', 1, 'T001', 1, 1, 120, 30, 'GR', 'S', 'A4'), ('007', 1, 'F001', 1, 1, 0, 30, 'NC', 'S', 'A4'),
+    ('001', 1, 'F001', 1, 1, 0, 30, 'FAC', 'S', 'A4'), ('002', 1, 'B001', 1, 1, 0, 30, 'BOL', 'S', 'A4'),
+    ('005', 1, 'T001', 1, 1, 120, 30, 'GR', 'S', 'A4'), ('003', 1, 'F001', 1, 1, 0, 30, 'NC', 'S', 'A4'),
     ('033', 1, '001', 1, 1, 0, 30, 'GI', 'S', 'A4'), ('040', 1, 'P001', 1, 1, 0, 30, 'PER', 'S', 'A4'),
     ('067', 3, 'F003', 1, 1, 0, 30, 'FVE', 'S', 'TICKET'), ('068', 3, 'B003', 1, 1, 0, 30, 'BVE', 'S', 'TICKET'), ('069', 1, 'FC01', 1, 1, 0, 30, 'NCE', 'S', 'TICKET'),
     ('069', 2, 'BC02', 1, 1, 0, 30, 'NCE', 'N', 'TICKET');

@@ -7,7 +7,7 @@ INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, a
     ('001', '01', 'VENTA', 'VTA', 'N', 'N', 'S', 2, '005') ON CONFLICT DO NOTHING;
 -- The receipt (boleta) of a web order without RUC is sold the same way, from the web warehouse's stock; its only motive.
 INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, abreviado, flag_predeterminado, flag_contra_guia, flag_contra_stock, idmovimiento, codigo_documento_almacen) VALUES
-    ('003', '01', 'VENTA', 'VTA', 'S', 'N', 'S', 2, '005') ON CONFLICT DO NOTHING;
+    ('002', '01', 'VENTA', 'VTA', 'S', 'N', 'S', 2, '005') ON CONFLICT DO NOTHING;
 
 -- The currencies' SUNAT (ISO 4217) code, which the invoicing screens read from the currency list.
 ALTER TABLE mb_demo.moneda ADD COLUMN IF NOT EXISTS codigo_sunat varchar(3);

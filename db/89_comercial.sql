@@ -21,7 +21,7 @@ INSERT INTO mb_demo.m_sucursales (idsucursal, sucursal, abreviado, nombre_tienda
 SELECT setval(pg_get_serial_sequence('mb_demo.m_sucursales', 'idsucursal'), GREATEST(2, (SELECT MAX(idsucursal) FROM mb_demo.m_sucursales)));
 -- The web branch's own series, which FacturarPedidos offers for the documents and the exit guide of its warehouse.
 INSERT INTO mb_demo.documento_serie (codigo_documento, numero_serie, serie, idsucursal, idempresa, numero_actual, numero_items, abreviado, flag_predeterminado, tipo_impresion, codigo_estado) VALUES
-    ('001', 2, 'F002', 2, 1, 0, 30, 'FAC', 'S', 'A4', '01'), ('003', 2, 'B002', 2, 1, 0, 30, 'BOL', 'S', 'A4', '01'),
+    ('001', 2, 'F002', 2, 1, 0, 30, 'FAC', 'S', 'A4', '01'), ('002', 2, 'B002', 2, 1, 0, 30, 'BOL', 'S', 'A4', '01'),
     ('005', 2, 'T002', 2, 1, 0, 30, 'GR', 'S', 'A4', '01') ON CONFLICT DO NOTHING;
 -- The Tortevex customer (774, the id its import and settlement screens name) and its stores: each store's code in the
 -- Tortevex files (sucursal_tortevex) and the warehouse that holds its stock (0: none).

@@ -58,7 +58,7 @@ namespace RabbitMQ
                 IDPERSONA = Cliente(documento),
                 // Paid on the web (cash) unless the store gives payment terms (the term of as many days); invoiced (factura) to a RUC of 11 digits, else a receipt (boleta).
                 CODIGO_FORPAG = Primero(FormaPagoBL.listarTodos().Select("nro_dias = " + ((int?)(o["payment_terms"] as JObject)?["due_in_days"] ?? 0)), "codigo_forpag", "001"),
-                CODIGO_DOCUMENTO_GENERAR = (documento ?? "").Trim().Length == 11 ? "001" : "003",
+                CODIGO_DOCUMENTO_GENERAR = (documento ?? "").Trim().Length == 11 ? "001" : "002",
                 // Facturar Pedidos adds the IGV to the prices ("S") unless the store's prices include it ("N").
                 FLAG_PRECIO_IMPONIBLE = incluido ? "N" : "S",
                 IDALMACEN = Primero(Almacen_BL.Lista_CB_Externo(false, " a.almacen like '% on web%' AND A.IDALMACEN IN ( SELECT X1.IDALMACEN FROM M_SUCURSALES X1 WITH (NOLOCK) WHERE X1.IDTIPO_SUCURSAL = 9 ) ", 0).Select(), "idalmacen"),

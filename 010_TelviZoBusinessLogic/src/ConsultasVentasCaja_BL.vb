@@ -215,12 +215,14 @@ Public Class ConsultasVentasCaja_BL
         Return If(DocumentoVenta_BL.Fecha(v), Today).Date
     End Function
 
-    ''' <summary>The POS document codes (ticket and pre-printed) of each kind of the closing.</summary>
+    ''' <summary>The POS document codes (ticket and pre-printed) of each kind of the closing; the tickets are those the POS issues: with
+    ''' electronic invoicing on (IsFacElectronica "1") the doc_comprobante_ codes, as FacturaBoleta gives 067/068, else the doc_ticket_ ones.</summary>
     Private Shared Function Documentos(Tipo As String) As String()
+        Dim ticket = If(ConfigurationManager.AppSettings("IsFacElectronica") = "1", "doc_comprobante_", "doc_ticket_")
         Select Case Tipo
-            Case "001" : Return {ConfigurationManager.AppSettings("doc_ticket_factura"), "001"}
-            Case "002" : Return {ConfigurationManager.AppSettings("doc_ticket_boleta"), "003"}
-            Case Else : Return {ConfigurationManager.AppSettings("doc_ticket_notacredito"), "007"}
+            Case "001" : Return {ConfigurationManager.AppSettings(ticket & "factura"), "001"}
+            Case "002" : Return {ConfigurationManager.AppSettings(ticket & "boleta"), "002"}
+            Case Else : Return {ConfigurationManager.AppSettings(ticket & "notacredito"), "003"}
         End Select
     End Function
 

@@ -32,13 +32,13 @@ Public Class ConfiguracionTests
 
     <Fact>
     Public Sub Serie_da_el_siguiente_numero()
-        Dim BE = Documento_Serie_BL.traerSerie("003", 901, 0)
+        Dim BE = Documento_Serie_BL.traerSerie("002", 901, 0)
         Dim nueva = BE.NumeroSerie = 0
-        BE.Codigo_documento = "003" : BE.NumeroSerie = 901 : BE.NumeroActual = 41 : BE.Idsucursal = 1 : BE.Idempresa = 1 : BE.Abreviado = "BOL"
+        BE.Codigo_documento = "002" : BE.NumeroSerie = 901 : BE.NumeroActual = 41 : BE.Idsucursal = 1 : BE.Idempresa = 1 : BE.Abreviado = "BOL"
         Assert.True(If(nueva, Documento_Serie_BL.Nuevo(BE), Documento_Serie_BL.actualiza(BE)))
-        Assert.Equal(42, Documento_Serie_BL.traerSerie("003", 901, 0).NumeroActual + 1)
-        Assert.Single(Documento_Serie_BL.Lista_CB("003", "a.idsucursal='1'", 0).Select("numero_serie=901"))
-        Assert.Equal(0, Documento_Serie_BL.traerSerie("003", 99999, 0).NumeroSerie)
+        Assert.Equal(42, Documento_Serie_BL.traerSerie("002", 901, 0).NumeroActual + 1)
+        Assert.Single(Documento_Serie_BL.Lista_CB("002", "a.idsucursal='1'", 0).Select("numero_serie=901"))
+        Assert.Equal(0, Documento_Serie_BL.traerSerie("002", 99999, 0).NumeroSerie)
     End Sub
 
 End Class

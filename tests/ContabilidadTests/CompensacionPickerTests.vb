@@ -9,7 +9,7 @@ Public Class CompensacionPickerTests
     Public Sub Documentos_compensados_salen_del_selector()
         Dim ids As New List(Of Integer)
         For Each total In {120D, -120D}
-            ids.Add(Provision_BL.Nuevo(New Provision_BE With {.Codigo_Documento = If(total > 0, "001", "007"), .Documento = "F002-" & New Random().Next(1, 999999),
+            ids.Add(Provision_BL.Nuevo(New Provision_BE With {.Codigo_Documento = If(total > 0, "001", "003"), .Documento = "F002-" & New Random().Next(1, 999999),
                 .IdPersona = 2, .Tipo_Persona = 2, .Fecha = Today, .Vencimiento = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Total_Soles = total, .A_Pagar = "S"}, 0, Nothing))
         Next
         ' The filter the screen hands to Tran_Registrado.

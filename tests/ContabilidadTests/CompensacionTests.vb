@@ -14,12 +14,12 @@ Public Class CompensacionTests
 
     <Fact>
     Public Sub Compensa_factura_con_nota_de_credito()
-        Dim factura = Provision("001", 200D), nota = Provision("007", -200D, Nothing)
+        Dim factura = Provision("001", 200D), nota = Provision("003", -200D, Nothing)
         Dim BE As New Compensacion_BE With {.Fecha = New Date(2026, 5, 20), .Glosa = "COMPENSACION NC", .Importe = 200D, .Tipo_Cambio = 3.75D, .IdPersona = 2, .Tipo_Persona = 2,
             .Codigo_Moneda = "01", .Por_Pagar = "S", .Por_Cobrar = "N", .Detalles = New List(Of Compensacion_BE.DetalleBE)}
         Dim pagos As New List(Of Provision_BE.MovimientoBE)
         For Each p In {factura, nota}
-            BE.Detalles.Add(New Compensacion_BE.DetalleBE With {.Cuenta = "4212", .IdPersona = 2, .Tipo_Persona = 2, .Codigo_Documento = If(p = factura, "001", "007"),
+            BE.Detalles.Add(New Compensacion_BE.DetalleBE With {.Cuenta = "4212", .IdPersona = 2, .Tipo_Persona = 2, .Codigo_Documento = If(p = factura, "001", "003"),
                 .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .DH = If(p = factura, "D", "H"), .Importe = 200D, .IdProvision = p, .No_Registrado = "N", .Adelanto = "N"})
             pagos.Add(New Provision_BE.MovimientoBE With {.IdProvision = p, .Codigo_Banco = "", .Cuenta_Banco = "", .Tipo_Pago = "03", .Fecha = BE.Fecha, .Importe = 200D,
                 .Importe_Soles = If(p = factura, 200D, -200D), .Importe_Dolares = 0, .Tipo_Cambio = 3.75D, .Es_Detraccion = "N"})

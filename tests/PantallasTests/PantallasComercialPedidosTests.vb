@@ -69,10 +69,10 @@ Public Class PantallasComercialPedidosTests
 
     <Fact>
     Public Sub FacturarPedidosFacturaConBoletaElPedidoWebSinEmpresaYSuSalidaDelAlmacenWeb()
-        ' A store order with no company to invoice: the loader asks for a receipt (003), prices with IGV included; given a global discount
+        ' A store order with no company to invoice: the loader asks for a receipt (002), prices with IGV included; given a global discount
         ' of 5.00 in PedidosEdit (5.90 with IGV), as the order's total (202.00) has it taken off.
         Dim BE As New Pedidos_BE With {.IDPERSONA = 1, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2, .CODIGO_MONEDA = "01",
-            .CODIGO_FORPAG = "001", .CODIGO_DOCUMENTO_GENERAR = "003", .FLAG_PRECIO_IMPONIBLE = "N", .PORCENTAJE_IMPUESTO = 18, .DESCUENTO_IMPORTE = 5D, .IMPORTE_TOTAL = 202D,
+            .CODIGO_FORPAG = "001", .CODIGO_DOCUMENTO_GENERAR = "002", .FLAG_PRECIO_IMPONIBLE = "N", .PORCENTAJE_IMPUESTO = 18, .DESCUENTO_IMPORTE = 5D, .IMPORTE_TOTAL = 202D,
             .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 3, .PRECIO_PUBLICO = 69.3D, .IMPORTE_TOTAL = 207.9D}})}
         Dim BL As New Pedidos_BL
         BL.nuevo(BE)
@@ -85,7 +85,7 @@ Public Class PantallasComercialPedidosTests
                 Assert.Equal("171.19", Facturar(pantalla, BE.IDPEDIDO, Nothing).ExtendedProperties("neto"))
             End Using
             Dim idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
-            Assert.Equal("003 202.00", Ejecutar("SELECT codigo_documento || ' ' || importe_total FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt))
+            Assert.Equal("002 202.00", Ejecutar("SELECT codigo_documento || ' ' || importe_total FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt))
             Assert.Equal(3D, CDec(Ejecutar("SELECT d.cantidad FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idtransaccion = @t AND k.codigo_documento = '005' AND k.idalmacen = 91", "@t", idt)))
         Finally
             Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p))", "@p", BE.IDPEDIDO)
@@ -106,7 +106,7 @@ Public Class PantallasComercialPedidosTests
         ' Two web orders for a receipt, whose motive VENTA sells on a guide; b, the newer, is invoiced first.
         Dim ped = {"1000100001", "1000100002"}.Select(Function(p)
                                                           Dim BE As New Pedidos_BE With {.IDPERSONA = 1, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2,
-                                                              .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .CODIGO_DOCUMENTO_GENERAR = "003", .IMPORTE_TOTAL = 59, .Detalles = New List(Of Pedidos_BE.DetalleBE)(
+                                                              .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .CODIGO_DOCUMENTO_GENERAR = "002", .IMPORTE_TOTAL = 59, .Detalles = New List(Of Pedidos_BE.DetalleBE)(
                                                               {New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = p, .CANTIDAD = 1, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 59}})}
                                                           BL.nuevo(BE) : BL.envioAprobacion(BE.IDPEDIDO, "ADMIN") : BL.aprobarPedido(BE.IDPEDIDO, 0)
                                                           Return BE.IDPEDIDO

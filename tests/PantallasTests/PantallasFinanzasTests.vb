@@ -154,13 +154,13 @@ Public Class PantallasFinanzasTests
                 Confirmando(AddressOf compra.Grabar)
                 Dim honorario As Tran_Documento_Recepcion_Honorario_Edit = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Documento_Recepcion_Honorario_Edit"))
                 Ctl(honorario, "busProveedor").Codigo = CStr(Ejecutar("SELECT idpersona FROM persona WHERE numero_identidad = '40123456'"))
-                Ctl(honorario, "busDocumento").Codigo = "002" : Ctl(honorario, "busPartida").Codigo = "E003"
+                Ctl(honorario, "busDocumento").Codigo = "030" : Ctl(honorario, "busPartida").Codigo = "E003"
                 Ctl(honorario, "txtSerieDocumento").EditValue = "001" : Ctl(honorario, "txtNumeroDocumento").EditValue = numero
                 Ctl(honorario, "txtGlosa").EditValue = "RECIBO DEL MENU" : Ctl(honorario, "txtImporte").EditValue = 500D
                 Confirmando(AddressOf honorario.Grabar)
             End Using
             Assert.Equal(118D, CDec(Ejecutar("SELECT total_soles FROM documentos_recepcion_cabecera WHERE codigo_documento = '001' AND documento = @d", "@d", numero)))
-            Assert.Equal(500D, CDec(Ejecutar("SELECT total_soles FROM documentos_recepcion_cabecera WHERE codigo_documento = '002' AND documento = @d", "@d", "001-" & numero)))
+            Assert.Equal(500D, CDec(Ejecutar("SELECT total_soles FROM documentos_recepcion_cabecera WHERE codigo_documento = '030' AND documento = @d", "@d", "001-" & numero)))
         Finally
             Ejecutar("DELETE FROM documentos_recepcion_detalle WHERE codigo_recepcion IN (SELECT codigo_recepcion FROM documentos_recepcion_cabecera WHERE documento IN (@a, @b))",
                      "@a", numero, "@b", "001-" & numero)

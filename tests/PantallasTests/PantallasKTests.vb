@@ -169,15 +169,15 @@ Public Class PantallasKTests
     Public Sub MotivoNuevoDeLaBoletaFacturaElPedidoWebSinRuc()
         ' A reason added on the documents screen (no code of its own, the other checks left unticked) for the receipt of a web order without RUC.
         Dim nombre = "WEB " & Now.Ticks Mod 100000000
-        Using motivo As New DocumentosMotivosEdit With {.Codigo_documento = "003"}
+        Using motivo As New DocumentosMotivosEdit With {.Codigo_documento = "002"}
             motivo.Show()
             Ctl(motivo, "txtMotivo").EditValue = nombre
             Ctl(motivo, "chkContraGuia").EditValue = "S"
             motivo.guardar()
         End Using
-        Dim codigo = Ejecutar("SELECT codigo_motivo FROM documento_motivo WHERE codigo_documento = '003' AND motivo = @m", "@m", nombre)
+        Dim codigo = Ejecutar("SELECT codigo_motivo FROM documento_motivo WHERE codigo_documento = '002' AND motivo = @m", "@m", nombre)
         Dim BE As New Pedidos_BE With {.IDPERSONA = 1, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2, .CODIGO_MONEDA = "01",
-            .CODIGO_FORPAG = "001", .CODIGO_DOCUMENTO_GENERAR = "003", .IMPORTE_TOTAL = 59,
+            .CODIGO_FORPAG = "001", .CODIGO_DOCUMENTO_GENERAR = "002", .IMPORTE_TOTAL = 59,
             .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 1, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 59}})}
         Dim BL As New Pedidos_BL
         BL.nuevo(BE)
@@ -204,7 +204,7 @@ Public Class PantallasKTests
                 pantalla.Grabar_Venta()
                 Terminado(Ctl(pantalla, "BackgroundWorker1"))
                 idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
-                Assert.Equal("003", Ejecutar("SELECT codigo_documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt))
+                Assert.Equal("002", Ejecutar("SELECT codigo_documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt))
             End Using
         Finally
             If idt IsNot Nothing Then
@@ -213,7 +213,7 @@ Public Class PantallasKTests
             End If
             Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
             Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
-            Ejecutar("DELETE FROM documento_motivo WHERE codigo_documento = '003' AND motivo = @m", "@m", nombre)
+            Ejecutar("DELETE FROM documento_motivo WHERE codigo_documento = '002' AND motivo = @m", "@m", nombre)
         End Try
     End Sub
 

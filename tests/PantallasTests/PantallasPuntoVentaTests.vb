@@ -604,6 +604,48 @@ Public Class PantallasPuntoVentaTests
         Assert.True(numero(ids(1)) > numero(ids(0)))
     End Sub
 
+    ''' <summary>A quick sale charged as a pre-printed Boleta (Cobrar, (B)oleta: the dialog's key B gives 002) to the walk-in customer (DNI): it is saved as
+    ''' 002 with the boleta's series (B001) and its number, and its ticket printed; the seed named 002 the fee receipt, which had no series, so
+    ''' Cobrar stopped (No se encontro ninguna Serie para el documento seleccionado) and nothing was saved.</summary>
+    <Fact>
+    Public Sub Cobro_de_venta_rapida_con_boleta_la_graba_como_002_con_su_serie()
+        Dim referencia = "BOL" & Now.Ticks.ToString
+        ConfigurationManager.AppSettings.Set("idalmacen", "1")
+        Dim antes = Errores()
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Dim pagado = False
+            Dim pagar As EventHandler = Sub(s, e)
+                                            For Each f In Application.OpenForms.OfType(Of Encuesta)().ToList()
+                                                f.Close()
+                                            Next
+                                            For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion)().ToList()
+                                                f.Aceptar(True)
+                                            Next
+                                            Dim documento = Application.OpenForms.OfType(Of FacturaBoletaDocManual)().FirstOrDefault(Function(f) f.Visible)
+                                            If documento IsNot Nothing Then documento.Aceptar("002") : Return   ' what its key B does
+                                            Dim pago = Application.OpenForms.OfType(Of VentaRapidaRetailFormaPago)().FirstOrDefault(Function(f) f.Visible)
+                                            If pago Is Nothing OrElse pagado Then Return
+                                            pagado = True
+                                            pago.EfectivoSoles_Actualizar(pago.S_Total)
+                                            pago.Validar_Panel_Cobranza()
+                                            pago.Imprimir()
+                                        End Sub
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            Ctl(pantalla, "btnVendedor").Checked = True
+            Ctl(pantalla, "busGeneral").Codigo = "1"
+            Ctl(pantalla, "txtoc").EditValue = referencia
+            AddHandler Application.Idle, pagar
+            pantalla.Cobrar()
+            RemoveHandler Application.Idle, pagar
+        End Using
+        Assert.Empty(Errores().Except(antes))
+        Dim numero = CInt(Ejecutar("SELECT numero_actual FROM documento_serie WHERE codigo_documento = '002' AND numero_serie = 1"))
+        Assert.Equal("002 1 " & numero, Ejecutar("SELECT codigo_documento || ' ' || numero_serie || ' ' || numero_documento FROM cabecera_documento WHERE referencia = @r", "@r", referencia))
+        Assert.Single(Directory.GetFiles(Path.Combine(ConfigurationManager.AppSettings("ruta_impresion_pos"), "impresora"), "B001-" & numero.ToString("00000000") & "_*.txt"))
+    End Sub
+
     ''' <summary>A factura to the RUC customer 15, then on the same quick-sale screen a boleta for the walk-in customer: Validar_Documento takes
     ''' the boleta (Limpiar left the customer's identity type at the RUC's "01", so it was refused), and the boleta is stored with the seeded generic
     ''' customer (codigo_auxiliar_pos was 00000000, so it was stored with idpersona 0 and no name).</summary>
@@ -689,12 +731,15 @@ Public Class PantallasPuntoVentaTests
 
     ''' <summary>Cierre de Caja (its menu row) on a past day of the register's sales in soles and dollars with change and an uncollected wholesale
     ''' credit invoice billed on the register's account (as Facturar Guias does): the totals show the soles cash net of the change, Cerrar Deposito saves the closing with its lines on the branch's deposit
-    ''' accounts, pressed again it is pending, the ticket prints with the dollars at the register's rate and the register's units, documents and discounts
-    ''' only (not the invoice's discounted line), and the next day closes in the same window.</summary>
+    ''' accounts, pressed again it is pending, the ticket prints with the dollars at the register's rate, the register's units, documents and discounts
+    ''' only (not the invoice's discounted line), and lists the day's Ticket Boleta (068, which the POS issues with electronic invoicing on) in its
+    ''' section, and the next day closes in the same window.</summary>
     <Fact>
     Public Sub Cierre_de_caja_con_factura_al_credito_se_graba_en_las_cuentas_de_la_sucursal()
         Dim dia = Today.AddDays(-New Random().Next(400, 30000))
-        TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(200, dia, "0001", Venta.Pago("001", "01", 110), Venta.Pago("000", "01", -10), Venta.Pago("001", "02", 20), Venta.Pago("002", "01", 25)), Nothing, Nothing)
+        Dim boleta = Venta.Nueva(200, dia, "0001", Venta.Pago("001", "01", 110), Venta.Pago("000", "01", -10), Venta.Pago("001", "02", 20), Venta.Pago("002", "01", 25))
+        boleta.Codigo_Documento = "068"   ' a Ticket Boleta, as the electronic register issues it
+        TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(boleta, Nothing, Nothing)
         TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(50, dia.AddDays(1), "0001", Venta.Pago("001", "01", 50)), Nothing, Nothing)
         TelviZo.BusinessLogic.Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = dia,
             .Fecha_Vencimiento = dia.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 328.8D, .Codigo_Banco = "01", .Cuenta_Banco = "0001",
@@ -727,6 +772,7 @@ Public Class PantallasPuntoVentaTests
         Assert.Matches(" -{11}\r\n +200\.00\r\n", texto)   ' DOCUMENTOS EMITIDOS: the register's ticket only
         Assert.DoesNotContain("328.80", texto)
         Assert.DoesNotContain("APLICADO", texto)
+        Assert.Matches("TICKET BOLETA(.|\n)*TB/" & boleta.Documento & " ", texto)
         Assert.Equal(50D, CDec(Ejecutar("SELECT venta_efectivo_soles FROM cierre_caja_deposito WHERE fecha_cierre = @d AND cuenta_banco = '0001'", "@d", dia.AddDays(1))))
         Assert.Equal("01 001 100.00 20.00 2", Ejecutar("SELECT a.codigo_moneda_soles || ' ' || a.cuenta_banco_soles || ' ' || a.venta_efectivo_soles || ' ' || " &
                                                    "a.venta_efectivo_dolares || ' ' || (SELECT COUNT(*) FROM cierre_caja_deposito_detalle d WHERE d.idcierre = a.idcierre) " &
