@@ -50,13 +50,16 @@ Partial Class FacturaBoletaLocal
         Me.GridView3.GridControl = Me.GridControl3
         Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.RepositoryItemMarqueeProgressBar2})
         Me.GridView2.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn31, Me.GridColumn32, Me.GridColumn33})
-        Me.GridColumn31.Caption = "Grid Column31"
+        Me.GridColumn31.Caption = "Documento"
+        Me.GridColumn31.FieldName = "documento"
         Me.GridColumn31.Visible = True
         Me.GridColumn31.VisibleIndex = 0
-        Me.GridColumn32.Caption = "Grid Column32"
+        Me.GridColumn32.Caption = "Fecha"
+        Me.GridColumn32.FieldName = "fecha_documento"
         Me.GridColumn32.Visible = True
         Me.GridColumn32.VisibleIndex = 1
-        Me.GridColumn33.Caption = "Grid Column33"
+        Me.GridColumn33.Caption = "Saldo"
+        Me.GridColumn33.FieldName = "saldo"
         Me.GridColumn33.Visible = True
         Me.GridColumn33.VisibleIndex = 2
         Me.cmdSalir.Location = New System.Drawing.Point(12, 40)

@@ -234,7 +234,7 @@ Partial Class FacturaBoletaNotaCreditoLocal
         Me.cbSerie.Properties.PopupWidth = 40
         Me.cbSerie.Properties.ShowFooter = False
         Me.cbSerie.Properties.ShowHeader = False
-        Me.cbSerie.Properties.ValueMember = "serie"
+        Me.cbSerie.Properties.ValueMember = "numero_serie"
         Me.cbSerie.Size = New System.Drawing.Size(71, 28)
         Me.cbSerie.TabIndex = 0
         '

@@ -17,7 +17,9 @@ Public Class DocumentoVenta_BL
         "c.idpromocion, c.puntos_ganados, c.tipo_venta AS tipoventa, c.referencia, c.idmotivo_manual, c.motivo_sunat, c.tipo_cambio_venta, c.usuario_creacion, c.idauditoria, " &
         "c.idsucursal AS sucursal_origen, (SELECT s.flag_matricial FROM m_sucursales s WHERE s.idsucursal = c.idsucursal) AS flag_matricial, c.porcentaje_descuento AS porc_descuento, " &
         "COALESCE((SELECT v.vendedor FROM vendedor v WHERE v.codigo_vendedor = c.idvendedor), '') AS nombre_vendedor, " &
-        "COALESCE((SELECT r.fecha_documento FROM cabecera_documento r WHERE r.idtransaccion = COALESCE(NULLIF(c.codigo_movimiento_caja_ref, 0), c.idtransaccion_referencia)), c.fecha_documento) AS documento_ref_fecha " &
+        "COALESCE((SELECT r.fecha_documento FROM cabecera_documento r WHERE r.idtransaccion = COALESCE(NULLIF(c.codigo_movimiento_caja_ref, 0), c.idtransaccion_referencia)), c.fecha_documento) AS documento_ref_fecha, " &
+        "CASE WHEN c.flag_notacredito = 'S' THEN ABS(c.importe_total) - COALESCE((SELECT SUM(m.importe_total) FROM movimiento_caja_venta m JOIN cabecera_documento v ON v.idtransaccion = m.idtransaccion " &
+        "WHERE m.codigo_forma_pagoventa = '004' AND m.codigo_movimiento_caja_ref = c.idtransaccion AND v.codigo_estado <> '05'), 0) ELSE c.importe_total - COALESCE(c.importe_acuenta, 0) END AS saldo " &
         "FROM cabecera_documento c LEFT JOIN documento d ON d.codigo_documento = c.codigo_documento) c"
 
     Friend Const Lineas As String = "SELECT d.idtransaccion, d.secuencia, d.codigo_producto, COALESCE(p.producto, d.producto) AS producto, COALESCE(p.producto, d.producto) AS descripcion, p.codigo_unimed, p.codigo_marca, " &
@@ -254,10 +256,12 @@ Public Class DocumentoVenta_BL
         Return ObtenerCabecera(Codigo_Movimiento_Caja, ConDetalle)
     End Function
 
-    ''' <summary>The document by type, number and series; Filtro is given SQL over the header (an empty entity when none matches).</summary>
+    ''' <summary>The document by type, number and series; Filtro is given SQL over the header (an empty entity when none matches). The credit
+    ''' note dialogs give the type as a pair of codes of their SQL list ("026', '069").</summary>
     Public Shared Function ObtenerCabecera_Documento(ByVal Codigo_Documento As Object, ByVal Numero_Documento As Object, ByVal Numero_Serie As Object, ByVal Filtro As Object) As DocumentoVenta_BE
-        Return Llenar(Datos.Tabla(Cabecera & " WHERE c.codigo_documento = @doc AND c.numero_documento = @n AND c.numero_serie = @s" & Datos.Filtro(Filtro) & " ORDER BY c.idtransaccion DESC",
-                                  "@doc", CStr(Codigo_Documento), "@n", CInt(Val(If(Numero_Documento, 0))), "@s", CInt(Val(If(Numero_Serie, 0)))))
+        Dim docs = CStr(Codigo_Documento).Split(","c).Select(Function(d) d.Trim(" "c, "'"c)).ToArray()
+        Return Llenar(Datos.Tabla(Cabecera & " WHERE c.codigo_documento IN (@doc, @doc2) AND c.numero_documento = @n AND c.numero_serie = @s" & Datos.Filtro(Filtro) & " ORDER BY c.idtransaccion DESC",
+                                  "@doc", docs(0), "@doc2", docs.Last(), "@n", CInt(Val(If(Numero_Documento, 0))), "@s", CInt(Val(If(Numero_Serie, 0)))))
     End Function
 
     Public Shared Function Listar_Todos_Detalles(ByVal Codigo_Movimiento_Caja As Object) As DataTable
@@ -315,7 +319,7 @@ Public Class DocumentoVenta_BL
 
     ''' <summary>Reasons of manual documents (IdMotivo 0: all active).</summary>
     Public Shared Function Listar_Motivo(ByVal IdMotivo As Object) As DataTable
-        Return Datos.Tabla("SELECT idmotivo, motivo FROM motivo_documento_manual WHERE codigo_estado = '01' AND (@id = 0 OR idmotivo = @id) ORDER BY idmotivo",
+        Return Datos.Tabla("SELECT idmotivo AS IDMOTIVO_MANUAL, motivo AS MOTIVO_MANUAL FROM motivo_documento_manual WHERE codigo_estado = '01' AND (@id = 0 OR idmotivo = @id) ORDER BY idmotivo",
                            "@id", CInt(Val(If(IdMotivo, 0))))
     End Function
 
@@ -338,6 +342,13 @@ Public Class DocumentoVenta_BL
     ''' <summary>Sets the document's series and next number from documento_serie (the register's series first) and moves the series on;
     ''' False when the document has no series. A manual document that brings its number keeps it.</summary>
     Friend Shared Function Numerar(l As Datos.Lote, BE As Documento_Caja_BE) As Boolean
+        ' the quick sale's pre-printed document brings its number as DocManual gives it, series-number ("001-125"): the series moves on to it,
+        ' as DocManual proposes the series' next number
+        Dim partes = If(BE.Documento, "").Split("-"c)
+        If BE.Flag_pos_manual = "S" AndAlso BE.Numero_Documento = 0 AndAlso partes.Length = 2 AndAlso IsNumeric(partes(0)) AndAlso IsNumeric(partes(1)) Then
+            BE.Numero_Serie = CInt(partes(0)) : BE.Numero_Documento = CInt(partes(1))
+            Documento_Serie_BL.Avanzar(l, BE.Codigo_Documento, BE.Numero_Serie, BE.Numero_Documento)
+        End If
         If BE.Flag_pos_manual = "S" AndAlso BE.Numero_Documento > 0 Then
             If String.IsNullOrEmpty(BE.Documento) Then BE.Documento = Format(BE.Numero_Serie, "000") & "-" & Format(BE.Numero_Documento, "00000000")
             Return True

@@ -231,9 +231,9 @@ Public Class Documento_Transaccion_BL
             For Each d In BE.Detalles
                 s += 1
                 l.Ejecutar("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, cantidad_regalo, precio_unitario, porcentaje_descuento, " &
-                    "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto, idpedido, idtransaccion_percepcion, porc_percepcion, importe_percepcion) VALUES (@id, @s, " &
+                    "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto, idpedido, idtransaccion_percepcion, porc_percepcion, importe_percepcion, codigo_unimed_sunat) VALUES (@id, @s, " &
                     "@Codigo_Producto, @Producto, @Cantidad, @Cantidad_Regalo, @Precio_Unitario, @Porc_Descuento, @Descuento, @Importe_SubTotal, @Importe_Impuesto, @Importe_Total, " &
-                    "COALESCE(@Flag_Inafecto, 'N'), @idpedido, @idtransaccion_percepcion, @Porc_Percepcion, @Importe_Percepcion)", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
+                    "COALESCE(@Flag_Inafecto, 'N'), @idpedido, @idtransaccion_percepcion, @Porc_Percepcion, @Importe_Percepcion, @Codigo_UniMed_SUNAT)", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
             Next
             ' The order's lines invoiced are served: the document points at its order.
             Servir(l, BE.IdTransaccion, 1)

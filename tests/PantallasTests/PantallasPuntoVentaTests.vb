@@ -363,6 +363,123 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>A quick sale's pre-printed Factura (Cobrar, Doc. (M)anual, (F)actura) to the RUC customer 15: DocManual lists the motives and
+    ''' takes the one picked (its look-up binds fields the motives' list did not give, so none could be picked) and proposes the series' next number;
+    ''' the sale is saved as manual with them (the number was dropped for the series' own), paid in cash, and its stock leaves.</summary>
+    <Fact>
+    Public Sub Factura_manual_de_venta_rapida_se_graba_con_su_motivo_y_numero()
+        ConfigurationManager.AppSettings.Set("idalmacen", "1")
+        Dim numero = 0
+        Dim motivos As DataTable = Nothing
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            Ctl(pantalla, "btnCliente").Checked = True
+            Ctl(pantalla, "busGeneral").Codigo = "15"
+            Ctl(pantalla, "btnVendedor").Checked = True
+            Ctl(pantalla, "busGeneral").Codigo = "1"
+            Dim vistos As New HashSet(Of Form)
+            Dim cobrar As EventHandler = Sub(s, e)
+                                             For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso Not vistos.Contains(x)).ToList()
+                                                 If TypeOf f Is Encuesta Then
+                                                     f.Close()
+                                                 ElseIf TypeOf f Is Mensaje_Confirmacion Then
+                                                     vistos.Add(f) : DirectCast(f, Mensaje_Confirmacion).Aceptar(True)
+                                                 ElseIf TypeOf f Is FacturaBoletaDocManual Then
+                                                     vistos.Add(f) : Ctl(f, "btnDocManual").PerformClick()
+                                                 ElseIf TypeOf f Is FacturaBoleta Then
+                                                     vistos.Add(f) : Ctl(f, "btnFactura").PerformClick()
+                                                 ElseIf TypeOf f Is DocManual Then
+                                                     vistos.Add(f)
+                                                     motivos = Ctl(f, "cboMotivo").Properties.DataSource
+                                                     Ctl(f, "cboMotivo").ItemIndex = 1
+                                                     numero = CInt(Ctl(f, "txtNumero").EditValue)
+                                                     DirectCast(f, DocManual).Grabar()
+                                                     If f.Visible Then DirectCast(f, DocManual).Salir()
+                                                 ElseIf TypeOf f Is VentaRapidaRetailFormaPago Then
+                                                     vistos.Add(f)
+                                                     Dim pago = DirectCast(f, VentaRapidaRetailFormaPago)
+                                                     pago.EfectivoSoles_Actualizar(pago.S_Total)
+                                                     pago.Validar_Panel_Cobranza()
+                                                     pago.Imprimir()
+                                                 End If
+                                             Next
+                                         End Sub
+            AddHandler Application.Idle, cobrar
+            pantalla.Cobrar()
+            RemoveHandler Application.Idle, cobrar
+        End Using
+        Assert.Equal("CORTE DE LUZ", motivos.Rows(0)("MOTIVO_MANUAL"))
+        Dim id = Ejecutar("SELECT idtransaccion FROM cabecera_documento WHERE codigo_documento = '001' AND numero_documento = @n", "@n", numero)
+        Assert.NotNull(id)
+        Assert.Equal("2 S 001-" & numero.ToString("0000000"), Ejecutar("SELECT idmotivo_manual || ' ' || flag_docmanual || ' ' || documento FROM cabecera_documento WHERE idtransaccion = @id", "@id", id))
+        ' the series moves on to it, so the next pre-printed document is proposed the number after it
+        Assert.Equal(numero, CInt(Ejecutar("SELECT numero_actual FROM documento_serie WHERE codigo_documento = '001' AND numero_serie = 1")))
+        Assert.Equal(1D, CDec(Ejecutar("SELECT SUM(d.cantidad) FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idtransaccion = @id AND k.tipo_movimiento = 'S' AND d.codigo_producto = @p",
+                                       "@id", id, "@p", Venta.Producto)))
+    End Sub
+
+    ''' <summary>A quick sale paid with the store's electronic credit note (Cobrar, N. Cred., Electronico, Este local, its series and typed number,
+    ''' Aceptar) and the rest in cash: the note's balance is taken; once spent it is refused to the next sale. The dialog's series is the series'
+    ''' number, which its lookup gave as the series' text (FC01), and the note's balance was not read.</summary>
+    <Fact>
+    Public Sub Venta_rapida_se_paga_con_una_nota_de_credito_del_local()
+        ConfigurationManager.AppSettings.Set("idalmacen", "1")
+        Dim nota = Venta.Nota(-50, "069")
+        nota.tipo_notacredito = 1
+        Dim idnota = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
+        Dim numero = CInt(Ejecutar("SELECT numero_documento FROM cabecera_documento WHERE idtransaccion = @id", "@id", idnota))
+        Dim pagos As New List(Of DataTable)
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Dim vistos As New HashSet(Of Form)
+            Dim cobrar As EventHandler = Sub(s, e)
+                                             For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso Not vistos.Contains(x)).ToList()
+                                                 vistos.Add(f)
+                                                 If TypeOf f Is Encuesta Then
+                                                     f.Close()
+                                                 ElseIf TypeOf f Is FacturaBoletaDocManual Then
+                                                     DirectCast(f, FacturaBoletaDocManual).Aceptar("068")
+                                                 ElseIf TypeOf f Is TicketDocManual Then
+                                                     Ctl(f, "btnElectronico").PerformClick()
+                                                 ElseIf TypeOf f Is LocalOrigen Then
+                                                     Ctl(f, "btnLocal").PerformClick()
+                                                 ElseIf TypeOf f Is FacturaBoletaNotaCreditoLocal Then
+                                                     Dim series As DataTable = Ctl(f, "cbSerie").Properties.DataSource
+                                                     Ctl(f, "cbSerie").ItemIndex = series.Rows.IndexOf(series.Select("serie = 'FC01'").Single())
+                                                     Ctl(f, "txtNumero").EditValue = numero
+                                                     DirectCast(f, FacturaBoletaNotaCreditoLocal).Aceptar()
+                                                     If f.Visible Then DirectCast(f, FacturaBoletaNotaCreditoLocal).Salir()
+                                                 ElseIf TypeOf f Is VentaRapidaRetailFormaPago Then
+                                                     Dim pago = DirectCast(f, VentaRapidaRetailFormaPago)
+                                                     Ctl(f, "btnNotaCredito").Checked = True
+                                                     pagos.Add(pago.Tabla_FPV.Copy())
+                                                     pago.Actualizar_Labels_Pago()
+                                                     pago.EfectivoSoles_Actualizar(CDec(GetType(VentaRapidaRetailFormaPago).GetField("SRecibir", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pago)))
+                                                     pago.Validar_Panel_Cobranza()
+                                                     pago.Imprimir()
+                                                 End If
+                                             Next
+                                         End Sub
+            For vez = 1 To 2
+                Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                Ctl(pantalla, "btnVendedor").Checked = True
+                Ctl(pantalla, "busGeneral").Codigo = "1"
+                AddHandler Application.Idle, cobrar
+                pantalla.Cobrar()
+                RemoveHandler Application.Idle, cobrar
+            Next
+        End Using
+        Dim pagada = Ejecutar("SELECT m.idtransaccion FROM movimiento_caja_venta m WHERE m.codigo_forma_pagoventa = '004' AND m.codigo_movimiento_caja_ref = @n", "@n", idnota)
+        Assert.Equal(50D, CDec(pagos(0).Select("codigo_forma_pagoventa = '004'").Single()("importe_total")))
+        Assert.Equal("004 50.00 | 001 39.90", Ejecutar("SELECT string_agg(codigo_forma_pagoventa || ' ' || importe_total, ' | ' ORDER BY secuencia_movimiento) FROM movimiento_caja_venta WHERE idtransaccion = @id AND importe_total > 0", "@id", pagada))
+        ' the spent note is refused to the second sale, which is paid in cash
+        Assert.Empty(pagos(1).Select("codigo_forma_pagoventa = '004'"))
+        Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM movimiento_caja_venta WHERE codigo_forma_pagoventa = '004' AND codigo_movimiento_caja_ref = @n", "@n", idnota)))
+    End Sub
+
     ''' <summary>Two walk-in sales in a row on one quick-sale screen, each with a product scanned twice, charged (Cobrar, a Ticket Boleta paid in
     ''' cash): each sale leaves the screen cleared for the next. Limpiar shows the global discounts' look-up at "0" after the screen has cleared
     ''' the table bound to it, which the look-up read as its rows were when bound.</summary>
