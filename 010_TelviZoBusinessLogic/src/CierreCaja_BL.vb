@@ -129,11 +129,12 @@ Public Class CierreCaja_BL
                            "@d", CDate(Desde).Date, "@h", CDate(Hasta).Date)
     End Function
 
-    ''' <summary>True when, on the branch's day, some valid register (POS) document's payments do not add up to its total (the closing is refused then).</summary>
+    ''' <summary>True when, on the branch's day, some valid register (POS) sale's payments do not add up to its total (the closing is refused then); a credit
+    ''' note is no sale paid (it is spent later as a payment form, 004).</summary>
     Public Shared Function Valida_Movimientos(ByVal IdSucursal As Integer, ByVal Fecha As Object) As Boolean
         Dim dia = CDate(Fecha).Date
         Return CInt(Datos.Escalar("SELECT COUNT(*) FROM cabecera_documento c WHERE c.idsucursal = @s AND c.fecha_documento >= @d AND c.fecha_documento < @h AND c.codigo_estado <> '05' " &
-                                  "AND c.flag_venta_credito <> 'S' AND c.flag_pos = 'S' AND ABS(c.importe_total - COALESCE((SELECT SUM(m.importe_total) FROM movimiento_caja_venta m " &
+                                  "AND c.flag_venta_credito <> 'S' AND c.flag_pos = 'S' AND COALESCE(c.flag_notacredito, 'N') <> 'S' AND ABS(c.importe_total - COALESCE((SELECT SUM(m.importe_total) FROM movimiento_caja_venta m " &
                                   "WHERE m.idtransaccion = c.idtransaccion), 0)) >= 0.01", "@s", IdSucursal, "@d", dia, "@h", dia.AddDays(1))) > 0
     End Function
 

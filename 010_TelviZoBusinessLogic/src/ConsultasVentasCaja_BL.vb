@@ -174,7 +174,7 @@ Public Class ConsultasVentasCaja_BL
     Private Const Lineas As String = "SELECT c.documento, c.fecha_documento, c.usuario_creacion, mo.abreviado AS mon, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, " &
         "l.cantidad, l.precio_unitario_real, l.precio_unitario, l.porc_descuento_real, l.porcentaje_descuento, l.glosa_descuento, l.importe_total FROM detalle_documento l " &
         "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
-        "LEFT JOIN moneda mo ON mo.codigo_moneda = c.codigo_moneda WHERE" & Valido
+        "LEFT JOIN moneda mo ON mo.codigo_moneda = c.codigo_moneda WHERE COALESCE(c.flag_notacredito, 'N') <> 'S' AND" & Valido
 
     Private Shared Function PorVendedor(Desde As Object, Hasta As Object, Donde As String, ParamArray p() As Object) As DataTable
         Dim par As New List(Of Object)({"@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1)})

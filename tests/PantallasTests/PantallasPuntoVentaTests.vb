@@ -849,7 +849,7 @@ Public Class PantallasPuntoVentaTests
     ''' <summary>Cierre de Caja (its menu row) on a past day of the register's sales in soles and dollars with change and an uncollected wholesale
     ''' credit invoice billed on the register's account (as Facturar Guias does): the totals show the soles cash net of the change, Cerrar Deposito saves the closing with its lines on the branch's deposit
     ''' accounts, pressed again it is pending, the ticket prints with the dollars at the register's rate, the register's units, documents and discounts
-    ''' only (not the invoice's discounted line), and lists the day's Ticket Boleta (068, which the POS issues with electronic invoicing on) in its
+    ''' only (not the invoice's discounted line, nor a ticket credit note's line as a price change), and lists the day's Ticket Boleta (068, which the POS issues with electronic invoicing on) in its
     ''' section, and the next day closes in the same window.</summary>
     <Fact>
     Public Sub Cierre_de_caja_con_factura_al_credito_se_graba_en_las_cuentas_de_la_sucursal()
@@ -857,6 +857,9 @@ Public Class PantallasPuntoVentaTests
         Dim boleta = Venta.Nueva(200, dia, "0001", Venta.Pago("001", "01", 110), Venta.Pago("000", "01", -10), Venta.Pago("001", "02", 20), Venta.Pago("002", "01", 25))
         boleta.Codigo_Documento = "068"   ' a Ticket Boleta, as the electronic register issues it
         TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(boleta, Nothing, Nothing)
+        Dim nota = Venta.Nota(-50, "069")   ' a ticket credit note: its line at the list price, negated
+        nota.Fecha = dia : nota.Detalles(0).Precio_Unitario_Real = 50
+        TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
         TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(50, dia.AddDays(1), "0001", Venta.Pago("001", "01", 50)), Nothing, Nothing)
         TelviZo.BusinessLogic.Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = dia,
             .Fecha_Vencimiento = dia.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 328.8D, .Codigo_Banco = "01", .Cuenta_Banco = "0001",
@@ -886,9 +889,10 @@ Public Class PantallasPuntoVentaTests
         Dim texto = File.ReadAllText(ticket.FullName)
         Assert.Matches("Total en S/ +: +200\.00", texto)
         Assert.Matches("UNID\. VENDIDAS +1\.00", texto)
-        Assert.Matches(" -{11}\r\n +200\.00\r\n", texto)   ' DOCUMENTOS EMITIDOS: the register's ticket only
+        Assert.Matches(" -{11}\r\n +150\.00\r\n", texto)   ' DOCUMENTOS EMITIDOS: the register's ticket and credit note only
         Assert.DoesNotContain("328.80", texto)
         Assert.DoesNotContain("APLICADO", texto)
+        Assert.DoesNotContain("VENDIDO", texto)   ' the credit note's line is no price change
         Assert.Matches("TICKET BOLETA(.|\n)*TB/" & boleta.Documento & " ", texto)
         Assert.Equal(50D, CDec(Ejecutar("SELECT venta_efectivo_soles FROM cierre_caja_deposito WHERE fecha_cierre = @d AND cuenta_banco = '0001'", "@d", dia.AddDays(1))))
         Assert.Equal("01 001 100.00 20.00 2", Ejecutar("SELECT a.codigo_moneda_soles || ' ' || a.cuenta_banco_soles || ' ' || a.venta_efectivo_soles || ' ' || " &
