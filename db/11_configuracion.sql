@@ -164,9 +164,12 @@ INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, dh, codig
     ('030', 'RECIBO POR HONORARIOS', 'RH', 'H', '02', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'S', 'S');
 
 INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, abreviado, flag_predeterminado) VALUES
-    ('005', '01', 'VENTA', 'VTA', 'S'), ('005', '04', 'TRASLADO ENTRE ESTABLECIMIENTOS', 'TRA', 'N'),
-    ('003', '01', 'ANULACION DE LA OPERACION', 'ANU', 'S'), ('003', '07', 'DEVOLUCION POR ITEM', 'DEV', 'N'),
-    ('069', '01', 'ANULACION DE LA OPERACION', 'ANU', 'S'), ('069', '07', 'DEVOLUCION POR ITEM', 'DEV', 'N');
+    ('005', '01', 'VENTA', 'VTA', 'S'), ('005', '04', 'TRASLADO ENTRE ESTABLECIMIENTOS', 'TRA', 'N');
+-- A credit note's motives (Reg. Doc. Ventas) are against the invoice it refers to, and take its goods back into the warehouse: on the entry
+-- document (007) under INGRESO POR DEVOLUCION DE VENTA (9).
+INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, abreviado, flag_predeterminado, flag_requiere_factura, idmovimiento, codigo_documento_almacen) VALUES
+    ('003', '01', 'ANULACION DE LA OPERACION', 'ANU', 'S', 'S', 9, '007'), ('003', '07', 'DEVOLUCION POR ITEM', 'DEV', 'N', 'S', 9, '007'),
+    ('069', '01', 'ANULACION DE LA OPERACION', 'ANU', 'S', 'S', 9, '007'), ('069', '07', 'DEVOLUCION POR ITEM', 'DEV', 'N', 'S', 9, '007');
 
 INSERT INTO mb_demo.documento_serie (codigo_documento, numero_serie, serie, idsucursal, idempresa, numero_actual, numero_items, abreviado, flag_predeterminado, tipo_impresion) VALUES
     ('001', 1, 'F001', 1, 1, 0, 30, 'FAC', 'S', 'A4'), ('002', 1, 'B001', 1, 1, 0, 30, 'BOL', 'S', 'A4'),

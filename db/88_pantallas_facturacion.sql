@@ -12,8 +12,3 @@ INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, a
 -- The currencies' SUNAT (ISO 4217) code, which the invoicing screens read from the currency list.
 ALTER TABLE mb_demo.moneda ADD COLUMN IF NOT EXISTS codigo_sunat varchar(3);
 UPDATE mb_demo.moneda SET codigo_sunat = CASE codigo_moneda WHEN '01' THEN 'PEN' WHEN '02' THEN 'USD' END WHERE codigo_sunat IS NULL;
-
--- A credit note's motives (Reg. Doc. Ventas) are against the invoice it refers to, and take its goods back into the warehouse: on the entry
--- document (007) under INGRESO POR DEVOLUCION DE VENTA.
-UPDATE mb_demo.documento_motivo SET flag_requiere_factura = 'S', idmovimiento = 9, codigo_documento_almacen = '007'
-WHERE codigo_documento IN (SELECT codigo_documento FROM mb_demo.documento WHERE flag_notacredito = 'S') AND codigo_documento_almacen IS NULL;
