@@ -347,7 +347,7 @@ Public Class PantallasOtrasTests
             pantalla.Id_Registro = 0
             pantalla.Show()
             Ctl(pantalla, "busDocumento").Codigo = "001"
-            Ctl(pantalla, "cbReferencia").EditValue = CStr(Ejecutar("SELECT MIN(autorizacion) FROM sri_autorizacion WHERE codigo_documento = '001'"))
+            Ctl(pantalla, "cbReferencia").EditValue = CStr(Ejecutar("SELECT autorizacion FROM sri_autorizacion WHERE codigo_documento = '001' ORDER BY idautorizacion LIMIT 1"))
             Ctl(pantalla, "busCliente").Codigo = "15"
             Ctl(pantalla, "busAlmacen").Codigo = "1"
             Ctl(pantalla, "cboVendedor").Codigo = "1"
