@@ -3,7 +3,7 @@
 Public Class ConsultasVentasCaja_BL
 
     Private Const Valido As String = " c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h"
-    ''' <summary>The register's (POS) documents only, as Listar_Cierre_Caja_Documento takes them: the settings' account (@cta).</summary>
+    ''' <summary>The register's (POS) documents only: the settings' account (@cta).</summary>
     Private Const DeCaja As String = " AND c.cuenta_banco = @cta AND c.flag_pos = 'S'"
 
     ''' <summary>The register's takings between the dates per payment form (imp_s soles, imp_d dollars): the sales' payments (the change given back, 000,
@@ -33,7 +33,7 @@ Public Class ConsultasVentasCaja_BL
         Dim docs = Documentos(Tipo)
         Return Datos.Tabla("SELECT c.idtransaccion, c.codigo_movimiento_caja, c.codigo_documento, c.numero_serie, c.numero_documento, c.documento, c.fecha_documento, c.fecha_creacion, " &
             "c.idpersona, c.nombre, c.codigo_moneda, m.abreviado AS mon, c.importe_total, c.codigo_estado, c.usuario_creacion FROM cabecera_documento c LEFT JOIN moneda m ON m.codigo_moneda = c.codigo_moneda " &
-            "WHERE c.codigo_documento IN (@d1, @d2) AND c.flag_docmanual = @man AND c.fecha_documento >= @d AND c.fecha_documento < @h AND c.cuenta_banco = @cta AND c.flag_pos = 'S' " &
+            "WHERE c.codigo_documento IN (@d1, @d2) AND c.flag_docmanual = @man AND c.fecha_documento >= @d AND c.fecha_documento < @h" & DeCaja & " " &
             "AND (c.codigo_estado = '05') = @anul AND (@vp = false OR c.flag_venta_personal = 'S') ORDER BY c.numero_serie, c.numero_documento",
             "@d1", docs(0), "@d2", docs(1), "@man", If(Manual = "S", "S", "N"), "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1), "@cta", ConfigurationManager.AppSettings("cuenta_banco"),
             "@anul", Anulados, "@vp", VentaPersonal)
@@ -66,13 +66,13 @@ Public Class ConsultasVentasCaja_BL
 
     ''' <summary>Lines sold between the dates below the list price (precio_unitario_real is the list price).</summary>
     Public Shared Function Listar_Cierre_Caja_Cambio_Precio(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
-        Return Datos.Tabla(Lineas & DeCaja & " AND l.precio_unitario_real > 0 AND l.precio_unitario <> l.precio_unitario_real ORDER BY c.documento", "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1),
+        Return Datos.Tabla(Lineas & " AND l.precio_unitario_real > 0 AND l.precio_unitario <> l.precio_unitario_real ORDER BY c.documento", "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1),
                            "@cta", ConfigurationManager.AppSettings("cuenta_banco"))
     End Function
 
     ''' <summary>Lines sold between the dates with a discount, with its reason.</summary>
     Public Shared Function Listar_Cierre_Caja_Cambio_Descuento(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
-        Return Datos.Tabla(Lineas & DeCaja & " AND l.porcentaje_descuento > 0 ORDER BY c.documento", "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1),
+        Return Datos.Tabla(Lineas & " AND l.porcentaje_descuento > 0 ORDER BY c.documento", "@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1),
                            "@cta", ConfigurationManager.AppSettings("cuenta_banco"))
     End Function
 
@@ -174,7 +174,7 @@ Public Class ConsultasVentasCaja_BL
     Private Const Lineas As String = "SELECT c.documento, c.fecha_documento, c.usuario_creacion, mo.abreviado AS mon, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, " &
         "l.cantidad, l.precio_unitario_real, l.precio_unitario, l.porc_descuento_real, l.porcentaje_descuento, l.glosa_descuento, l.importe_total FROM detalle_documento l " &
         "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
-        "LEFT JOIN moneda mo ON mo.codigo_moneda = c.codigo_moneda WHERE COALESCE(c.flag_notacredito, 'N') <> 'S' AND" & Valido
+        "LEFT JOIN moneda mo ON mo.codigo_moneda = c.codigo_moneda WHERE COALESCE(c.flag_notacredito, 'N') <> 'S' AND" & Valido & DeCaja
 
     Private Shared Function PorVendedor(Desde As Object, Hasta As Object, Donde As String, ParamArray p() As Object) As DataTable
         Dim par As New List(Of Object)({"@d", Dia(Desde), "@h", Dia(Hasta).AddDays(1)})
