@@ -6,15 +6,16 @@ Public Class ConsultasVentasCaja_BL
     ''' <summary>The register's (POS) documents only: the settings' account (@cta).</summary>
     Private Const DeCaja As String = " AND c.cuenta_banco = @cta AND c.flag_pos = 'S'"
 
-    ''' <summary>The register's takings between the dates per payment form (imp_s soles, imp_d dollars): the sales' payments (the change given back, 000,
-    ''' netted into cash, 001), the cash movements under their closing codes (995 fondo, 996 ingresos, 997 salidas, 998 devoluciones) and the currency exchanges (999).</summary>
+    ''' <summary>The register's takings between the dates per payment form (imp_s soles, imp_d dollars): the POS sales' payments (the change given back, 000,
+    ''' netted into cash, 001), the cash movements under their closing codes (001 a collection's cash, 995 fondo, 996 ingresos, 997 salidas, 998 devoluciones)
+    ''' and the currency exchanges (999). A wholesale document's payments are collections, counted by the cash they leave (movimiento_caja).</summary>
     Public Shared Function Listar_Cierre_Caja(ByVal Codigo_Banco As Object, ByVal Cuenta_Banco As Object, ByVal IdEmpresa As Object, ByVal IdSucursal As Object,
                                               ByVal Desde As Object, ByVal Hasta As Object) As DataTable
         Return Datos.Tabla("SELECT x.codigo_forma_pagoventa, COALESCE(f.forma_pagoventa, t.tipo_movimientocaja, 'CAMBIO DE MONEDA') AS forma_pagoventa, " &
             "SUM(x.imp_s) AS imp_s, SUM(x.imp_d) AS imp_d FROM (" &
             "SELECT CASE m.codigo_forma_pagoventa WHEN '000' THEN '001' ELSE m.codigo_forma_pagoventa END AS codigo_forma_pagoventa, CASE WHEN m.codigo_moneda = '02' THEN 0 ELSE m.importe_total END AS imp_s, CASE WHEN m.codigo_moneda = '02' THEN m.importe_me ELSE 0 END AS imp_d " &
             "FROM movimiento_caja_venta m INNER JOIN cabecera_documento c ON c.idtransaccion = m.idtransaccion WHERE" & Valido &
-            " AND c.codigo_banco = @b AND c.cuenta_banco = @c AND c.idempresa = @e AND c.idsucursal = @s " &
+            " AND c.codigo_banco = @b AND c.cuenta_banco = @c AND c.idempresa = @e AND c.idsucursal = @s AND c.flag_pos = 'S' " &
             "UNION ALL SELECT t.codigo_forma_pagoventa, CASE WHEN k.codigo_moneda = '02' THEN 0 ELSE k.importe END * CASE WHEN t.tipo = 'S' THEN -1 ELSE 1 END, " &
             "CASE WHEN k.codigo_moneda = '02' THEN k.importe ELSE 0 END * CASE WHEN t.tipo = 'S' THEN -1 ELSE 1 END FROM movimiento_caja k " &
             "INNER JOIN tipo_movimiento_caja t ON t.codigo_tipo_movimientocaja = k.codigo_tipo_movimientocaja WHERE k.codigo_banco = @b AND k.cuenta_banco = @c AND k.fecha >= @d AND k.fecha < @h " &

@@ -67,7 +67,7 @@ Public Class FinanzasContabilidadTests
         Assert.Equal(2, Documento_Transaccion_BL.Listar_Todos_Movimientos(doc.IdTransaccion).Rows.Count)
         Dim pagos = Documento_Caja_BL.Listar_Todos_Movimientos(doc.IdTransaccion, Nothing, Nothing)
         Assert.Equal(150D, CDec(pagos.Select("codigo_moneda='02'")(0)("importe_mn")))
-        Assert.Equal(300D, CDec(ConsultasVentasCaja_BL.Listar_Cierre_Caja("01", cuenta, 1, 1, Today, Today).Select("codigo_forma_pagoventa='995'")(0)("imp_s")))
+        Assert.Equal(300D, CDec(ConsultasVentasCaja_BL.Listar_Cierre_Caja("01", cuenta, 1, 1, Today, Today).Select("codigo_forma_pagoventa='001'")(0)("imp_s")))
     End Sub
 
     <Fact>

@@ -861,10 +861,16 @@ Public Class PantallasPuntoVentaTests
         nota.Fecha = dia : nota.Detalles(0).Precio_Unitario_Real = 50
         TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
         TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(50, dia.AddDays(1), "0001", Venta.Pago("001", "01", 50)), Nothing, Nothing)
-        TelviZo.BusinessLogic.Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = dia,
+        Dim factura As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = dia,
             .Fecha_Vencimiento = dia.AddDays(30), .IdPersona = 3, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = 328.8D, .Codigo_Banco = "01", .Cuenta_Banco = "0001",
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE) From {New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
-            .Precio_Unitario = 328.8D, .Porc_Descuento = 10, .Importe_Total = 328.8D}}}, Nothing, Nothing, Nothing, Nothing, Nothing)
+            .Precio_Unitario = 328.8D, .Porc_Descuento = 10, .Importe_Total = 328.8D}}}
+        TelviZo.BusinessLogic.Documento_Transaccion_BL.Nuevo(factura, Nothing, Nothing, Nothing, Nothing, Nothing)
+        ' 30.00 of it collected in cash at the register (Facturacion's Grabar): its payment and the cash it leaves in the register
+        TelviZo.BusinessLogic.Documento_Caja_BL.NuevoMovimiento(New Documento_Caja_BE With {.Codigo_Movimiento_Caja = factura.IdTransaccion, .Movimientos = New List(Of Documento_Caja_BE.MovimientoBE) From {
+            New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = "001", .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 30, .Fecha = dia, .Flag_NC_Otro_Pos = "N"}}},
+            New Movimiento_Caja_Venta_BE With {.Grabar = True, .Codigo_Banco = "01", .Cuenta_Banco = "0001", .Fecha = dia, .Glosa = "INGRESO DE DINERO POR VENTA", .Codigo_Moneda = "01",
+            .Codigo_Tipo_MovimientoCaja = "001", .Tipo_Cambio = 3.75D, .Indicador = 1, .Importe = 30})
         Dim antes = Errores()
         Using principal As New Principal
             principal.Show()
@@ -874,7 +880,7 @@ Public Class PantallasPuntoVentaTests
             Ctl(cierre, "deFechaInicio").EditValue = dia
             cierre.Buscar()
             Terminado(Ctl(cierre, "BackgroundWorker1"))
-            Assert.Equal({"100.00", "20.00", "25.00"}, {Ctl(cierre, "txtEfectivo_S").Text, Ctl(cierre, "txtEfectivo_D").Text, Ctl(cierre, "txtVentasTarjetas").Text})
+            Assert.Equal({"130.00", "20.00", "25.00"}, {Ctl(cierre, "txtEfectivo_S").Text, Ctl(cierre, "txtEfectivo_D").Text, Ctl(cierre, "txtVentasTarjetas").Text})
             DirectCast(Ctl(cierre, "btnCerrarDeposito"), DevExpress.XtraBars.BarItem).PerformClick()
             DirectCast(Ctl(cierre, "btnCerrarDeposito"), DevExpress.XtraBars.BarItem).PerformClick()   ' again: Cierre con Deposito Pendiente
             cierre.Imprimir_Ticket()
@@ -887,15 +893,16 @@ Public Class PantallasPuntoVentaTests
         Assert.Empty(Errores().Except(antes))
         Dim ticket = New DirectoryInfo(ConfigurationManager.AppSettings("ruta_impresion_pos")).GetFiles("*.txt").OrderBy(Function(f) f.LastWriteTime).Last()
         Dim texto = File.ReadAllText(ticket.FullName)
-        Assert.Matches("Total en S/ +: +200\.00", texto)
+        Assert.Matches("Total en S/ +: +230\.00", texto)
         Assert.Matches("UNID\. VENDIDAS +1\.00", texto)
         Assert.Matches(" -{11}\r\n +150\.00\r\n", texto)   ' DOCUMENTOS EMITIDOS: the register's ticket and credit note only
         Assert.DoesNotContain("328.80", texto)
         Assert.DoesNotContain("APLICADO", texto)
         Assert.DoesNotContain("VENDIDO", texto)   ' the credit note's line is no price change
+        Assert.DoesNotContain("FONDO DE CAJA", texto)   ' the collection is cash, deposited with the sales'
         Assert.Matches("TICKET BOLETA(.|\n)*TB/" & boleta.Documento & " ", texto)
         Assert.Equal(50D, CDec(Ejecutar("SELECT venta_efectivo_soles FROM cierre_caja_deposito WHERE fecha_cierre = @d AND cuenta_banco = '0001'", "@d", dia.AddDays(1))))
-        Assert.Equal("01 001 100.00 20.00 2", Ejecutar("SELECT a.codigo_moneda_soles || ' ' || a.cuenta_banco_soles || ' ' || a.venta_efectivo_soles || ' ' || " &
+        Assert.Equal("01 001 130.00 20.00 2", Ejecutar("SELECT a.codigo_moneda_soles || ' ' || a.cuenta_banco_soles || ' ' || a.venta_efectivo_soles || ' ' || " &
                                                    "a.venta_efectivo_dolares || ' ' || (SELECT COUNT(*) FROM cierre_caja_deposito_detalle d WHERE d.idcierre = a.idcierre) " &
                                                    "FROM cierre_caja_deposito a WHERE a.fecha_cierre = @d AND a.cuenta_banco = '0001'", "@d", dia))
     End Sub
