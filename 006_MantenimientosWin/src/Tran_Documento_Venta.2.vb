@@ -239,7 +239,7 @@ Partial Public Class Tran_Documento_Venta
             ' condition, so every branch is listed.
             If flag_registroVentas Then sucursal = 0
             filtro += IIf(sucursal > 0, " and a.idsucursal=" & sucursal, "")
-            TB = Documento_Transaccion_BL.Listar_Todos_Cabecera(fechaIni, fechaFin, filtro, Pos:=True)
+            TB = Documento_Transaccion_BL.Listar_Todos_Cabecera(fechaIni, fechaFin, filtro, Pos:=True, Firmado:=True)
             ' Every row starts with "ok" unticked. AcceptChanges then marks the rows unchanged, so
             ' this reset does not count as a pending edit.
             For Each x As DataRow In TB.Rows

@@ -342,14 +342,14 @@ Public Class DocumentoVenta_BL
     ''' <summary>Sets the document's series and next number from documento_serie (the register's series first) and moves the series on;
     ''' False when the document has no series. A manual document that brings its number keeps it.</summary>
     Friend Shared Function Numerar(l As Datos.Lote, BE As Documento_Caja_BE) As Boolean
-        ' the quick sale's pre-printed document brings its number as DocManual gives it, series-number ("001-125"): the series moves on to it,
-        ' as DocManual proposes the series' next number
+        ' the quick sale's pre-printed document brings its number as DocManual gives it, series-number ("001-125"; the manual credit note
+        ' has it split already): the series moves on to it, as DocManual proposes the series' next number
         Dim partes = If(BE.Documento, "").Split("-"c)
         If BE.Flag_pos_manual = "S" AndAlso BE.Numero_Documento = 0 AndAlso partes.Length = 2 AndAlso IsNumeric(partes(0)) AndAlso IsNumeric(partes(1)) Then
             BE.Numero_Serie = CInt(partes(0)) : BE.Numero_Documento = CInt(partes(1))
-            Documento_Serie_BL.Avanzar(l, BE.Codigo_Documento, BE.Numero_Serie, BE.Numero_Documento)
         End If
         If BE.Flag_pos_manual = "S" AndAlso BE.Numero_Documento > 0 Then
+            Documento_Serie_BL.Avanzar(l, BE.Codigo_Documento, BE.Numero_Serie, BE.Numero_Documento)
             If String.IsNullOrEmpty(BE.Documento) Then BE.Documento = Format(BE.Numero_Serie, "000") & "-" & Format(BE.Numero_Documento, "00000000")
             Return True
         End If

@@ -44,6 +44,9 @@ Public Class Documento_Transaccion_BL
     Private Shared ReadOnly CarteraConPos As String = Cartera.Replace("WHERE a.flag_pos = 'N'", "WHERE 1 = 1").Replace("COALESCE(m.cobrado, 0)",
         "CASE WHEN a.flag_pos = 'S' THEN a.importe_acuenta ELSE COALESCE(m.cobrado, 0) END")
 
+    ''' <summary>CarteraConPos with a wholesale credit note's amounts (stored positive; documento.flag_notacredito) negative, as the POS ones are stored.</summary>
+    Private Shared ReadOnly CarteraFirmada As String = CarteraConPos.Replace("a.importe_", "CASE WHEN a.flag_pos = 'N' AND c.flag_notacredito = 'S' THEN -1 ELSE 1 END * a.importe_")
+
     Private Const Movimientos As String = "SELECT a.idtransaccion, a.movimiento, a.fecha, a.fecha_cobranza, a.codigo_forma_pagoventa, f.forma_pagoventa AS forma_pago, a.codigo_moneda, " &
         "a.importe, a.importe_mn, a.importe_me, a.importe_mn AS importe_soles, a.importe_me AS importe_dolares, a.tipo_cambio, a.importe_retenido, a.codigo_banco, a.cuenta_banco, " &
         "a.numero_cheque, a.banco_cheque, a.flag_cheque, a.glosa, a.documento_referencia, a.documento_referencia AS recibo_cobranza, a.iddistribucion, a.idpedido, a.idliquidacion, " &
@@ -57,17 +60,19 @@ Public Class Documento_Transaccion_BL
     ''' porc_impuesto, the branch's centro_costo, idvoucher_cobranza (of its collections, else of its register's payments) and its number
     ''' (cobranza), flag_periodo_cerrado (the sales book's period of the document is
     ''' closed; no points are paid on these documents); ok is the unticked Boolean mark of the lists that pick documents. Pos lists the
-    ''' POS sales too, as Reg. Doc. Ventas and Contabilizar Ventas do (they open and post them); the receivables leave it unset.</summary>
+    ''' POS sales too, as Reg. Doc. Ventas and Contabilizar Ventas do (they open and post them); the receivables leave it unset. Firmado (Reg. Doc. Ventas'
+    ''' list) gives a wholesale credit note's amounts negative, a credit against the customer; posting reads them positive.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String, Optional ByVal FechaCorte As Object = Nothing,
                                                  Optional ByVal Cancelados As Boolean = False, Optional ByVal Con_Saldo As Boolean = False, Optional ByVal Todos As Boolean = False,
-                                                 Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False, Optional ByVal Pos As Boolean = False) As DataTable
+                                                 Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False, Optional ByVal Pos As Boolean = False,
+                                                 Optional ByVal Firmado As Boolean = False) As DataTable
         Dim saldo = If(Con_Saldo, " WHERE a.saldo <> 0", If(Cancelados, " WHERE a.saldo = 0", ""))
         Return Datos.Booleano(Datos.Tabla("SELECT a.*, (SELECT " & Voucher_BL.Comprobante & " FROM voucher v WHERE v.idvoucher = a.idvoucher_cobranza) AS cobranza FROM (SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, x.flag_percepcion, x.importe_percepcion, s.centro_costo, 0 AS puntos_aplicados, " &
                            "COALESCE((SELECT MAX(y.idvoucher_cobranza) FROM movimiento_documento y WHERE y.idtransaccion = a.idtransaccion AND y.codigo_estado <> '05'), " &
                            "(SELECT MAX(z.idvoucher_cobranza) FROM movimiento_caja_venta z WHERE z.idtransaccion = a.idtransaccion), 0) AS idvoucher_cobranza, " &
                            "COALESCE((SELECT k.flag_cerrado FROM libro_contable_cierre k JOIN libro_contable_detalle l ON l.codigo_libro = k.codigo_libro " &
                            "AND l.concepto = 'REGISTRO DE VENTAS' WHERE k.anio = EXTRACT(YEAR FROM a.fecha_documento) AND k.mes = EXTRACT(MONTH FROM a.fecha_documento) LIMIT 1), 'N') AS flag_periodo_cerrado FROM (" &
-                           If(Pos, CarteraConPos, Cartera) & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & ") a " &
+                           If(Firmado, CarteraFirmada, If(Pos, CarteraConPos, Cartera)) & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & ") a " &
                            "JOIN cabecera_documento x ON x.idtransaccion = a.idtransaccion LEFT JOIN m_sucursales s ON s.idsucursal = x.idsucursal) a ORDER BY a.fecha_documento DESC, a.idtransaccion DESC",
                            "@ini", FechaIni, "@fin", FechaFin), "ok")
     End Function

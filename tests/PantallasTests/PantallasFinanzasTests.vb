@@ -10,15 +10,31 @@ Public Class PantallasFinanzasTests
         Entorno.Iniciar()
     End Sub
 
-    ''' <summary>A credit invoice (30 days) of one line for the amount, as Reg. Doc. Ventas saves it.</summary>
-    Private Shared Function VentaAlCredito(importe As Decimal, Optional persona As Integer = 3) As Documento_Transaccion_BE
-        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
+    ''' <summary>A credit invoice (30 days; or the document given) of one line for the amount, as Reg. Doc. Ventas saves it.</summary>
+    Private Shared Function VentaAlCredito(importe As Decimal, Optional persona As Integer = 3, Optional documento As String = "001") As Documento_Transaccion_BE
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = documento, .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
             .IdPersona = persona, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe,
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
             .Precio_Unitario = importe, .Importe_Total = importe}})}
         Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
         Return doc
     End Function
+
+    ''' <summary>Reg. Doc. Ventas' list (its menu row): a credit note (003, stored positive as its editor saves it) reads as a credit, so an invoice and
+    ''' its note net to nothing owed.</summary>
+    <Fact>
+    Public Sub ListaDeVentasLeeLaNotaDeCreditoComoAbono()
+        Dim factura = VentaAlCredito(387.9D), nota = VentaAlCredito(387.9D, documento:="003")
+        Using principal As New Principal
+            principal.Show()
+            Dim lista As Tran_Documento_Venta = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Documento_Venta"))
+            lista.Actualizar()
+            Terminado(Ctl(lista, "BackgroundWorker1"))
+            Dim filas = DirectCast(Ctl(lista, "GridControl2").DataSource, DataTable).Select("idtransaccion IN (" & factura.IdTransaccion & ", " & nota.IdTransaccion & ")", "idtransaccion")
+            Assert.Equal({387.9D, -387.9D}, filas.Select(Function(f) CDec(f("importe_total_soles"))))
+            Assert.Equal(0D, filas.Sum(Function(f) CDec(f("importe_saldo_soles"))))
+        End Using
+    End Sub
 
     ''' <summary>Compensación (293), No Registrado: a Haber line comes back negative, so it cancels a Debe line of the same amount.</summary>
     <Fact>

@@ -317,6 +317,41 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(2.5D, CDec(entrada("costo_movimientod")))
     End Sub
 
+    ''' <summary>A sale's manual credit note (VentaRapidaNuevaNCLocal, Imprimir, Manual, DocManual's motive and proposed number, Si): saved as the
+    ''' credit note 003 (doc_notacredito_manual) with that number, and the series of 003 moves on to it, so the next one is proposed the number after it.</summary>
+    <Fact>
+    Public Sub Nota_de_credito_manual_se_graba_como_003_y_mueve_su_serie()
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59)), Nothing, Nothing)
+        Dim numero = 0
+        Dim vistos As New HashSet(Of Form)
+        Dim responder As EventHandler = Sub(s, e)
+                                            For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso Not vistos.Contains(x)).ToList()
+                                                If TypeOf f Is TicketDocManual Then
+                                                    vistos.Add(f) : Ctl(f, "btnManual").PerformClick()
+                                                ElseIf TypeOf f Is DocManual Then
+                                                    vistos.Add(f)
+                                                    Ctl(f, "cboMotivo").ItemIndex = 0
+                                                    numero = CInt(Ctl(f, "txtNumero").EditValue)
+                                                    DirectCast(f, DocManual).Grabar()
+                                                ElseIf TypeOf f Is Mensaje_Confirmacion Then
+                                                    vistos.Add(f) : DirectCast(f, Mensaje_Confirmacion).Aceptar(True)
+                                                End If
+                                            Next
+                                        End Sub
+        Using mdi As New Form With {.IsMdiContainer = True}, pantalla As New VentaRapidaNuevaNCLocal With {.Idtransaccion = id}
+            mdi.Show()
+            pantalla.MdiParent = mdi
+            pantalla.Show()
+            Ctl(pantalla, "GridView2").FocusedRowHandle = 0
+            Ctl(pantalla, "GridView2").SetFocusedRowCellValue("cantidad", 1)
+            AddHandler Application.Idle, responder
+            pantalla.Imprimir()
+            RemoveHandler Application.Idle, responder
+        End Using
+        Assert.Equal("003 001-" & numero.ToString("0000000"), Ejecutar("SELECT codigo_documento || ' ' || documento FROM cabecera_documento WHERE idtransaccion_referencia = @id", "@id", id))
+        Assert.Equal(numero, CInt(Ejecutar("SELECT numero_actual FROM documento_serie WHERE codigo_documento = '003' AND numero_serie = 1")))
+    End Sub
+
     ''' <summary>The advance deposited at a register (IngresoCaja, as DepositosGarantiasEdit opens it): saved, then its receipt goes to the
     ''' shared ticket printer through "print /d:", here the spool printer of stubs/Print.</summary>
     <Fact>
