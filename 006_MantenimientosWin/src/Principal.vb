@@ -156,7 +156,7 @@ Public Class Principal
                 pantalla.idsucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))
             Case "VentaRapidaRetail", "VentaRapidaRetailEC", "VentaRapidaRetailEditLocal"
                 pantalla.TBTarjeta = New FormaPagoComercial_BL().Listar_Todos_Tarjetas_Credito()
-                If TypeOf pantalla Is VentaRapidaRetailEditLocal Then Return Elegir(pantalla, Busqueda.Ventas, False)
+                If TypeOf pantalla Is VentaRapidaRetailEditLocal Then Return Elegir(pantalla, Busqueda.VentasYNotas, False)
                 pantalla.TBValesAutomaticos = New ValeAutomatico_BL().ValesAutomaticosVigentes(CInt(ConfigurationManager.AppSettings("idsucursal")))
                 pantalla.TBValesXAplicar = New DataTable
                 pantalla.TBValesXAplicarCategoria = New DataTable
@@ -190,6 +190,7 @@ Public Class Principal
         Ventas = 9503
         CentrosCosto = 9504
         SaldosIniciales = 9505
+        VentasYNotas = 9506
     End Enum
 
     ''' <summary>

@@ -21,7 +21,7 @@ Public Class Kardex_BL
         "d.precio_unitario, d.costo_movimiento, d.costo_movimientod, d.precio_venta, d.importe_total, d.idorden, d.idrequerimiento, d.idsolicitud, d.idpedido, " &
         "d.idseparacion, d.idkardex_referencia, d.idmaquinaria, d.partida, d.numero_lote, d.glosa_detalle, d.cantidad_facturada, d.cantidad_devuelta, d.codigo_estado, " &
         "d.porc_descuento, d.cantidad * d.precio_unitario * d.porc_descuento / 100 AS descuento, d.importe_subtotal, d.importe_impuesto, d.glosa_detalle AS glosa, d.idkardex_referencia AS idguia, " &
-        "k.idalmacen, k.fecha, k.tipo_movimiento, p.codigo_barras, p.codigo_padre, p.color, p.talla, p.producto_padre AS generico, p.flag_inafecto, p.flag_no_kardex, p.codigo_caja, p.codigo_botella, " &
+        "k.idalmacen, k.fecha, k.tipo_movimiento, k.codigo_documento, k.numero_serie, k.numero_documento, p.codigo_barras, p.codigo_padre, p.color, p.talla, p.producto_padre AS generico, p.flag_inafecto, p.flag_no_kardex, p.codigo_caja, p.codigo_botella, " &
         "CAST(NULL AS varchar(50)) AS codigo_producto_conversion, CAST(NULL AS varchar(50)) AS codigo_compra, CAST(NULL AS varchar(20)) AS cuenta_consumo, " &
         "CAST(NULL AS varchar(20)) AS cuenta_costo, 0 AS iditem_frente, d.cantidad AS cajas, CAST(0 AS numeric(18,4)) AS botellas, " &
         "CAST(0 AS numeric(18,4)) AS stock_cajas, CAST(0 AS numeric(18,4)) AS stock_botellas, " &

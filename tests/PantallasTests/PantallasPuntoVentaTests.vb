@@ -635,6 +635,28 @@ Public Class PantallasPuntoVentaTests
         Assert.Contains("Fecha Ref : " & fecha.ToString("dd/MM/yyyy"), File.ReadAllText(ticket.FullName))
     End Sub
 
+    ''' <summary>A quick sale's pre-printed Factura (001, doc_factura_manual) reopened in VentaRapidaRetailEditLocal (menu 95) offers Vista Previa,
+    ''' which previews it with its line (its stock exit's row gave no codigo_documento, which stopped the preview).</summary>
+    <Fact>
+    Public Sub Factura_manual_reabierta_muestra_su_vista_previa()
+        Dim BE = Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59))
+        BE.Codigo_Documento = "001" : BE.Flag_pos_manual = "S" : BE.Documento = "001-0000090"
+        Dim salida As New Kardex_BE With {.IdAlmacen = 1, .Fecha = Today, .Codigo_Documento = "PS", .Codigo_Moneda = "01", .IdMovimiento = 2,
+            .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Secuencia = 1, .Fecha = Today, .Codigo_Producto = Venta.Producto, .Cantidad = 1, .flag_consignacion = ""}}}
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(BE, salida, Nothing)
+        Dim antes = Errores(), previas = Application.OpenForms.Cast(Of Form).ToList()
+        Using pantalla As New VentaRapidaRetailEditLocal With {.Codigo_Movimiento_Caja = id, .Codigo_documento = "001"}
+            pantalla.Show()
+            Dim vista As DevExpress.XtraBars.BarItem = Ctl(pantalla, "btnVistaPrevia")
+            Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, vista.Visibility)
+            vista.PerformClick()
+        End Using
+        Assert.Empty(Errores().Except(antes))
+        Using previa = Application.OpenForms.Cast(Of Form).Except(previas).Single()
+            Assert.Contains(CStr(Ejecutar("SELECT producto FROM producto WHERE codigo_producto = @p", "@p", Venta.Producto)), previa.Controls.OfType(Of TextBox).Single().Text)
+        End Using
+    End Sub
+
     ''' <summary>The quick sale's ticket (VentaRapidaRetail.Imprimir_Ticket in the electronic demo store) carries the sale's own number, the one
     ''' its XML and the database give, not the document kind's abbreviation.</summary>
     <Fact>
