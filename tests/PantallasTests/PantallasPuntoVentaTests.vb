@@ -924,8 +924,8 @@ Public Class PantallasPuntoVentaTests
             .Precio_Unitario = 328.8D, .Porc_Descuento = 10, .Importe_Total = 328.8D}}}
         TelviZo.BusinessLogic.Documento_Transaccion_BL.Nuevo(factura, Nothing, Nothing, Nothing, Nothing, Nothing)
         ' 30.00 of it collected in cash at the register (Facturacion's Grabar): its payment and the cash it leaves in the register
-        TelviZo.BusinessLogic.Documento_Caja_BL.NuevoMovimiento(New Documento_Caja_BE With {.Codigo_Movimiento_Caja = factura.IdTransaccion, .Movimientos = New List(Of Documento_Caja_BE.MovimientoBE) From {
-            New Documento_Caja_BE.MovimientoBE With {.Codigo_Forma_PagoVenta = "001", .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 30, .Fecha = dia, .Flag_NC_Otro_Pos = "N"}}},
+        Dim cobro = Venta.Pago("001", "01", 30) : cobro.Fecha = dia
+        TelviZo.BusinessLogic.Documento_Caja_BL.NuevoMovimiento(New Documento_Caja_BE With {.Codigo_Movimiento_Caja = factura.IdTransaccion, .Movimientos = New List(Of Documento_Caja_BE.MovimientoBE) From {cobro}},
             New Movimiento_Caja_Venta_BE With {.Grabar = True, .Codigo_Banco = "01", .Cuenta_Banco = "0001", .Fecha = dia, .Glosa = "INGRESO DE DINERO POR VENTA", .Codigo_Moneda = "01",
             .Codigo_Tipo_MovimientoCaja = "001", .Tipo_Cambio = 3.75D, .Indicador = 1, .Importe = 30})
         Dim antes = Errores()
