@@ -274,8 +274,8 @@ Partial Public Class VentaRapidaRetailEdit
 
                 End If
 
-                ' The printed line amount is the stored total with its sign flipped.
-                X_Datarow("importe") = row2("importe_total") * -1
+                ' The printed line amount is the stored total, a sale's line positive as its total.
+                X_Datarow("importe") = row2("importe_total")
 
                 If PorcentajeDescuento > 0 Then
                     ' Discounted line subtotal. For example, 50 × 2 at 10 % gives 90.00.

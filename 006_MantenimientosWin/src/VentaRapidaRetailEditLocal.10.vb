@@ -321,8 +321,8 @@ Partial Public Class VentaRapidaRetailEditLocal
                     Tabla("pu_con_descuento") = fila("precio_unitario") - (fila("precio_unitario") * (porc_dscto / 100))
                 Else
                 End If
-                ' The stored detail total is printed with its sign inverted.
-                Tabla("importe") = fila("importe_total") * -1
+                ' The stored detail total is printed as it is, a sale's line positive as its total.
+                Tabla("importe") = fila("importe_total")
                 If porc_dscto > 0 Then
                     ' Line subtotal after discount, e.g. 2 units at 10.00 with 15% gives 17.00.
                     Tabla("importe_subtotal_item") = Format((fila("precio_unitario") * fila("cantidad")) - ((fila("precio_unitario") * (porc_dscto / 100)) * fila("cantidad")), "0.00")

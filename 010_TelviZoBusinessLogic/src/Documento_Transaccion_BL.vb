@@ -6,7 +6,7 @@ Imports System.Collections.Generic
 Public Class Documento_Transaccion_BL
 
     ''' <summary>One row per wholesale document with its collections and balance, alias a inside; callers append given SQL
-    ''' filters and close the parenthesis: Cartera &amp; " AND ..." &amp; ") a WHERE ...".</summary>
+    ''' filters and close the parenthesis: Cartera &amp; " AND ..." &amp; ") a WHERE ...". Each amount column is named, so a signed copy keeps it.</summary>
     Friend Const Cartera As String = "SELECT *, importe_total_soles AS importe_neto_cobrar_soles, importe_total_dolares AS importe_neto_cobrar_dolares, " &
         "importe_acuenta_soles AS importe_a_cuenta_total_soles, importe_acuenta_dolares AS importe_a_cuenta_total_dolares, saldo_total_soles AS importe_saldo_total_soles, " &
         "saldo_total_dolares AS importe_saldo_total_dolares FROM (SELECT a.idtransaccion, a.codigo_documento, c.abreviado AS abreviado, a.numero_serie, a.numero_documento, " &
@@ -18,7 +18,7 @@ Public Class Documento_Transaccion_BL
         "a.codigo_moneda, d.abreviado AS mon, d.moneda, COALESCE(m.cobrado, 0) AS importe_amortizacion, " &
         "a.tipo_cambio, a.codigo_forpag, f.forma_pago, a.idvendedor, v.vendedor, z.zona, a.iddistribucion, a.idpedido, a.idkardex, a.idvoucher, 0 AS idauditoria_vou, " &
         "0 AS idauditoria_kardex, 0 AS idprovision, COALESCE(a.glosa, '') AS glosa, a.comentario, a.documento_ref AS referencia, a.numero_unico, a.codigo_estado, e.estado, a.flag_contabilizado, " &
-        "a.importe_subtotal, a.importe_impuesto AS importe_igv, a.importe_descuento, a.importe_inafecto, a.importe_icbper, a.importe_total, a.importe_total AS total, " &
+        "a.importe_subtotal AS importe_subtotal, a.importe_impuesto AS importe_igv, a.importe_descuento AS importe_descuento, a.importe_inafecto AS importe_inafecto, a.importe_icbper AS importe_icbper, a.importe_total AS importe_total, a.importe_total AS total, " &
         "COALESCE(m.cobrado, 0) AS importe_acuenta, a.importe_total - COALESCE(m.cobrado, 0) AS saldo, a.usuario_creacion, a.maquina_creacion, a.idauditoria, " &
         "CASE WHEN a.codigo_moneda = '02' THEN a.importe_total * a.tipo_cambio ELSE a.importe_total END AS importe_total_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_total ELSE COALESCE(a.importe_total / NULLIF(a.tipo_cambio, 0), 0) END AS importe_total_dolares, " &
         "CASE WHEN a.codigo_moneda = '02' THEN a.importe_subtotal * a.tipo_cambio ELSE a.importe_subtotal END AS importe_subtotal_soles, CASE WHEN a.codigo_moneda = '02' THEN a.importe_subtotal ELSE COALESCE(a.importe_subtotal / NULLIF(a.tipo_cambio, 0), 0) END AS importe_subtotal_dolares, " &
@@ -47,6 +47,9 @@ Public Class Documento_Transaccion_BL
     ''' <summary>CarteraConPos with a wholesale credit note's amounts (stored positive; documento.flag_notacredito) negative, as the POS ones are stored.</summary>
     Private Shared ReadOnly CarteraFirmada As String = CarteraConPos.Replace("a.importe_", "CASE WHEN a.flag_pos = 'N' AND c.flag_notacredito = 'S' THEN -1 ELSE 1 END * a.importe_")
 
+    ''' <summary>CarteraConPos with a POS credit note's amounts (stored negative; its flag_notacredito) positive, as posting reads a wholesale one.</summary>
+    Private Shared ReadOnly CarteraContable As String = CarteraConPos.Replace("a.importe_", "CASE WHEN a.flag_pos = 'S' AND a.flag_notacredito = 'S' THEN -1 ELSE 1 END * a.importe_")
+
     Private Const Movimientos As String = "SELECT a.idtransaccion, a.movimiento, a.fecha, a.fecha_cobranza, a.codigo_forma_pagoventa, f.forma_pagoventa AS forma_pago, a.codigo_moneda, " &
         "a.importe, a.importe_mn, a.importe_me, a.importe_mn AS importe_soles, a.importe_me AS importe_dolares, a.tipo_cambio, a.importe_retenido, a.codigo_banco, a.cuenta_banco, " &
         "a.numero_cheque, a.banco_cheque, a.flag_cheque, a.glosa, a.documento_referencia, a.documento_referencia AS recibo_cobranza, a.iddistribucion, a.idpedido, a.idliquidacion, " &
@@ -61,7 +64,7 @@ Public Class Documento_Transaccion_BL
     ''' (cobranza), flag_periodo_cerrado (the sales book's period of the document is
     ''' closed; no points are paid on these documents); ok is the unticked Boolean mark of the lists that pick documents. Pos lists the
     ''' POS sales too, as Reg. Doc. Ventas and Contabilizar Ventas do (they open and post them); the receivables leave it unset. Firmado (Reg. Doc. Ventas'
-    ''' list) gives a wholesale credit note's amounts negative, a credit against the customer; posting reads them positive.</summary>
+    ''' list) gives a wholesale credit note's amounts negative, a credit against the customer; posting reads them positive, a POS note's too.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String, Optional ByVal FechaCorte As Object = Nothing,
                                                  Optional ByVal Cancelados As Boolean = False, Optional ByVal Con_Saldo As Boolean = False, Optional ByVal Todos As Boolean = False,
                                                  Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False, Optional ByVal Pos As Boolean = False,
@@ -72,7 +75,7 @@ Public Class Documento_Transaccion_BL
                            "(SELECT MAX(z.idvoucher_cobranza) FROM movimiento_caja_venta z WHERE z.idtransaccion = a.idtransaccion), 0) AS idvoucher_cobranza, " &
                            "COALESCE((SELECT k.flag_cerrado FROM libro_contable_cierre k JOIN libro_contable_detalle l ON l.codigo_libro = k.codigo_libro " &
                            "AND l.concepto = 'REGISTRO DE VENTAS' WHERE k.anio = EXTRACT(YEAR FROM a.fecha_documento) AND k.mes = EXTRACT(MONTH FROM a.fecha_documento) LIMIT 1), 'N') AS flag_periodo_cerrado FROM (" &
-                           If(Firmado, CarteraFirmada, If(Pos, CarteraConPos, Cartera)) & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & ") a " &
+                           If(Firmado, CarteraFirmada, If(Pos, CarteraContable, Cartera)) & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & ") a " &
                            "JOIN cabecera_documento x ON x.idtransaccion = a.idtransaccion LEFT JOIN m_sucursales s ON s.idsucursal = x.idsucursal) a ORDER BY a.fecha_documento DESC, a.idtransaccion DESC",
                            "@ini", FechaIni, "@fin", FechaFin), "ok")
     End Function
@@ -428,9 +431,9 @@ Public Class Documento_Transaccion_BL
         Return Datos.Tabla(Cartera & Datos.Filtro(Filtro) & ") a ORDER BY a.idtransaccion")
     End Function
 
-    ''' <summary>The credit notes of the period, the POS ones (flag_pos 'S', noted in the sale's flag_notacredito) with the others.</summary>
+    ''' <summary>The credit notes of the period, the POS ones (flag_pos 'S', noted in the sale's flag_notacredito) with the others, all negative.</summary>
     Public Shared Function traerTiposNC(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(CarteraConPos & " AND (c.flag_notacredito = 'S' OR a.flag_notacredito = 'S')" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento",
+        Return Datos.Tabla(CarteraFirmada & " AND (c.flag_notacredito = 'S' OR a.flag_notacredito = 'S')" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento",
                            "@ini", FechaIni, "@fin", FechaFin)
     End Function
 

@@ -21,7 +21,7 @@ Public Class PantallasFinanzasTests
     End Function
 
     ''' <summary>Reg. Doc. Ventas' list (its menu row): a credit note (003, stored positive as its editor saves it) reads as a credit, so an invoice and
-    ''' its note net to nothing owed.</summary>
+    ''' its note net to nothing owed; Punto de Venta's Reg. Doc. Ventas (83) reads it so too.</summary>
     <Fact>
     Public Sub ListaDeVentasLeeLaNotaDeCreditoComoAbono()
         Dim factura = VentaAlCredito(387.9D), nota = VentaAlCredito(387.9D, documento:="003")
@@ -34,6 +34,8 @@ Public Class PantallasFinanzasTests
             Assert.Equal({387.9D, -387.9D}, filas.Select(Function(f) CDec(f("importe_total_soles"))))
             Assert.Equal(0D, filas.Sum(Function(f) CDec(f("importe_saldo_soles"))))
         End Using
+        ' Punto de Venta's Reg. Doc. Ventas (83, TipoNotaCredito) lists it as a credit too, as it lists the POS notes.
+        Assert.Equal(-387.9D, CDec(Documento_Transaccion_BL.traerTiposNC(Nothing, Nothing, "a.idtransaccion=" & nota.IdTransaccion).Rows(0)("importe_total_soles")))
     End Sub
 
     ''' <summary>Compensación (293), No Registrado: a Haber line comes back negative, so it cancels a Debe line of the same amount.</summary>
@@ -238,6 +240,21 @@ Public Class PantallasFinanzasTests
         Assert.Equal("D 387.90, H 387.90", Ejecutar("SELECT string_agg(dh || ' ' || s, ', ' ORDER BY dh) FROM (SELECT dh, SUM(importe_soles) AS s FROM voucher_detalle " &
                                                     "WHERE idvoucher = @v GROUP BY dh) x", "@v", fila("idvoucher_cobranza")))
         Assert.StartsWith(Ejecutar("SELECT codigo_libro FROM voucher WHERE idvoucher = @v", "@v", fila("idvoucher_cobranza")) & "-", CStr(fila("cobranza")))
+    End Sub
+
+    ''' <summary>Contabilizar Ventas (318) posts a ticket credit note (069, stored negative as the POS note screen saves it) on its own amounts,
+    ''' the receivable to the credit and its tax and revenue to the debit, balanced.</summary>
+    <Fact>
+    Public Sub NotaDeCreditoDeTicketSeContabilizaCuadrada()
+        Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nota(-89.9D, "069"), Nothing, Nothing)
+        Using F As New ContabilizarVentas
+            F.Show()
+            F.actualizar_inicio() : F.actualizar_fin()
+            DirectCast(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion=" & id)(0)("ok") = True
+            F.voucherInicio()
+        End Using
+        Assert.Equal("D 40111 13.71, D 7011 76.19, H 1212 89.90", Ejecutar("SELECT string_agg(v.dh || ' ' || v.cuenta || ' ' || v.importe_soles, ', ' ORDER BY v.dh, v.cuenta) " &
+                                                                        "FROM voucher_detalle v JOIN cabecera_documento c ON c.idvoucher = v.idvoucher WHERE c.idtransaccion = @t", "@t", id))
     End Sub
 
     ''' <summary>Contabilizar Ventas (318, its menu row): point-of-sale sales paid VISA and cash, and MASTERCARD, post each card line on its card's

@@ -636,7 +636,7 @@ Public Class PantallasPuntoVentaTests
     End Sub
 
     ''' <summary>A quick sale's pre-printed Factura (001, doc_factura_manual) reopened in VentaRapidaRetailEditLocal (menu 95) offers Vista Previa,
-    ''' which previews it with its line (its stock exit's row gave no codigo_documento, which stopped the preview).</summary>
+    ''' which previews it with its line, its amount positive as the total (its stock exit's row gave no codigo_documento, which stopped the preview).</summary>
     <Fact>
     Public Sub Factura_manual_reabierta_muestra_su_vista_previa()
         Dim BE = Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59))
@@ -653,7 +653,9 @@ Public Class PantallasPuntoVentaTests
         End Using
         Assert.Empty(Errores().Except(antes))
         Using previa = Application.OpenForms.Cast(Of Form).Except(previas).Single()
-            Assert.Contains(CStr(Ejecutar("SELECT producto FROM producto WHERE codigo_producto = @p", "@p", Venta.Producto)), previa.Controls.OfType(Of TextBox).Single().Text)
+            Dim texto = previa.Controls.OfType(Of TextBox).Single().Text
+            Assert.Contains(CStr(Ejecutar("SELECT producto FROM producto WHERE codigo_producto = @p", "@p", Venta.Producto)), texto)
+            Assert.DoesNotContain("-59", texto)   ' its line's amount as the total, positive
         End Using
     End Sub
 
