@@ -397,12 +397,12 @@ Partial Public Class ContabilizarVentas
                                     If x.Cuenta.Substring(0, 2) = "70" Or x.Cuenta.Substring(0, 2) = "75" Then
                                         imp_ventas_dolares_global = Math.Abs(imp_desc_global_dolares) - imp_haber_dolares_global
                                         If row("flag_notacredito") = "S" Then
-                                            ' For a credit note the IIf always yields the absolute
-                                            ' dollar difference, which is subtracted. Otherwise
-                                            ' the signed difference is added. Example: debits
-                                            ' 118.00, credits 18.00 + 99.99 gives a difference of
-                                            ' 0.01, so the revenue line becomes 100.00.
-                                            x.Importe_Dolares = Math.Round(x.Importe_Dolares, 2, MidpointRounding.AwayFromZero) - IIf(imp_ventas_dolares < 0, Math.Abs(imp_ventas_dolares), imp_ventas_dolares)
+                                            ' For a credit note (its revenue on the debit) the
+                                            ' signed dollar difference is subtracted, as in soles.
+                                            ' Otherwise it is added. Example: debits 118.00,
+                                            ' credits 18.00 + 99.99 gives a difference of 0.01,
+                                            ' so the revenue line becomes 100.00.
+                                            x.Importe_Dolares = Math.Round(x.Importe_Dolares, 2, MidpointRounding.AwayFromZero) - IIf(imp_ventas_dolares > 0, Math.Abs(imp_ventas_dolares), imp_ventas_dolares)
                                         Else
                                             x.Importe_Dolares = Math.Round(x.Importe_Dolares, 2, MidpointRounding.AwayFromZero) + IIf(imp_ventas_dolares < 0, imp_ventas_dolares, Math.Abs(imp_ventas_dolares))
                                         End If

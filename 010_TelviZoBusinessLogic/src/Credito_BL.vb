@@ -91,7 +91,7 @@ Public Class Credito_BL
     End Function
 
     ''' <summary>The lines of the credit as its screen (Tran_Documento_Letra_X_Cobrar_Edit) shows and adds them: the invoices it
-    ''' cancels (no_registrado 'N', idtransaccion, from the collections with idfinanciamiento = the credit) and the ledger lines
+    ''' cancels (no_registrado 'N', idtransaccion, from the collections with idfinanciamiento = the credit; a credit note to the debit, negative) and the ledger lines
     ''' typed in (no_registrado 'S', credito_detalle); 0 gives the empty table.</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal IdCredito As Object) As DataTable
         Const Resto As String = "CAST(0 AS numeric(18,4)) AS dtc, CAST('' AS varchar(20)) AS analitico, CAST('' AS varchar(20)) AS centro_costo, CAST('' AS varchar(20)) AS partida, " &
@@ -100,10 +100,11 @@ Public Class Credito_BL
             "0 AS area_trabajo_gasto_aprobacion, CAST('' AS varchar(150)) AS area_trabajo_gasto_aprobacion_nombre, CAST('' AS varchar(50)) AS codigo_usuario_gasto_aprobacion, " &
             "CAST('' AS varchar(20)) AS analitico_contable, CAST('N' AS varchar(1)) AS adelanto, 0 AS cheque, 0 AS cheque_item, CAST('' AS varchar(3)) AS codigo_banco, " &
             "CAST('' AS varchar(30)) AS cuenta_banco, 0 AS idauditoria_cheque_recibo"
+        Const Signo As String = "CASE WHEN d.flag_notacredito = 'S' THEN -1 ELSE 1 END * "
         Dim t = Datos.Tabla("SELECT m.movimiento AS secuencia, CAST('N' AS varchar(1)) AS no_registrado, 0 AS idprovision, m.idtransaccion, CAST('DOCUMENTO' AS varchar(20)) AS tipo, " &
             "h.documento AS codigo, CAST(d.documento AS varchar(150)) AS descripcion, d.abreviado || ' ' || h.documento AS doc, h.codigo_documento, h.documento, CAST('' AS varchar(20)) AS cuenta, " &
-            "h.idpersona, 1 AS tipo_persona, p.persona, m.glosa, m.tipo_cambio, m.tipo_cambio AS tipo_cambio_original, CAST('H' AS varchar(1)) AS dh, m.codigo_moneda, m.importe, " &
-            "m.importe_mn AS total_soles, m.importe_me AS total_dolares, m.importe_mn AS importe_soles, m.importe_me AS importe_dolares, m.movimiento AS item, h.fecha_documento AS fecha_emision, COALESCE(h.flag_notacredito, 'N') AS flag_notacredito, " & Resto & " FROM movimiento_documento m " &
+            "h.idpersona, 1 AS tipo_persona, p.persona, m.glosa, m.tipo_cambio, m.tipo_cambio AS tipo_cambio_original, CAST(CASE WHEN d.flag_notacredito = 'S' THEN 'D' ELSE 'H' END AS varchar(1)) AS dh, m.codigo_moneda, " &
+            Signo & "m.importe AS importe, " & Signo & "m.importe_mn AS total_soles, " & Signo & "m.importe_me AS total_dolares, " & Signo & "m.importe_mn AS importe_soles, " & Signo & "m.importe_me AS importe_dolares, m.movimiento AS item, h.fecha_documento AS fecha_emision, COALESCE(h.flag_notacredito, 'N') AS flag_notacredito, " & Resto & " FROM movimiento_documento m " &
             "JOIN cabecera_documento h ON h.idtransaccion = m.idtransaccion LEFT JOIN documento d ON d.codigo_documento = h.codigo_documento LEFT JOIN persona p ON p.idpersona = h.idpersona " &
             "WHERE m.idfinanciamiento = @id AND m.codigo_estado <> '05' AND @id > 0 UNION ALL " &
             "SELECT 1000 + d.secuencia, 'S', 0, 0, 'CUENTA', d.cuenta, pc.descripcion, COALESCE(d.codigo_documento, '') || ' ' || COALESCE(d.documento, ''), d.codigo_documento, d.documento, " &

@@ -5,9 +5,9 @@ Imports System.Collections.Generic
 ''' distribution order) and the receivables that follow (balance = total - collections not annulled), retentions.</summary>
 Public Class Documento_Transaccion_BL
 
-    ''' <summary>One row per wholesale document with its collections and balance, alias a inside; callers append given SQL
-    ''' filters and close the parenthesis: Cartera &amp; " AND ..." &amp; ") a WHERE ...". Each amount column is named, so a signed copy keeps it.</summary>
-    Friend Const Cartera As String = "SELECT *, importe_total_soles AS importe_neto_cobrar_soles, importe_total_dolares AS importe_neto_cobrar_dolares, " &
+    ''' <summary>One row per wholesale document with its collections and balance, its amounts as stored, alias a inside; callers append given SQL
+    ''' filters and close the parenthesis: CarteraGuardada &amp; " AND ..." &amp; ") a WHERE ...". Each amount column is named, so a signed copy keeps it.</summary>
+    Private Const CarteraGuardada As String = "SELECT *, importe_total_soles AS importe_neto_cobrar_soles, importe_total_dolares AS importe_neto_cobrar_dolares, " &
         "importe_acuenta_soles AS importe_a_cuenta_total_soles, importe_acuenta_dolares AS importe_a_cuenta_total_dolares, saldo_total_soles AS importe_saldo_total_soles, " &
         "saldo_total_dolares AS importe_saldo_total_dolares FROM (SELECT a.idtransaccion, a.codigo_documento, c.abreviado AS abreviado, a.numero_serie, a.numero_documento, " &
         "a.documento, a.documento AS doc, (SELECT " & Voucher_BL.Comprobante & " FROM voucher v WHERE v.idvoucher = a.idvoucher) AS comprobante, a.fecha_documento, a.fecha_documento AS fecha, a.fecha_documento AS fecha_emision, a.fecha_vencimiento, " &
@@ -40,12 +40,18 @@ Public Class Documento_Transaccion_BL
         "JOIN cabecera_documento c2 ON c2.idtransaccion = y.idtransaccion WHERE y.codigo_estado <> '05' GROUP BY y.idtransaccion) m ON m.idtransaccion = a.idtransaccion " &
         "WHERE a.flag_pos = 'N'"
 
-    ''' <summary>Cartera with the POS documents (flag_pos 'S') too, paid as their importe_acuenta says (their payments at the register).</summary>
-    Private Shared ReadOnly CarteraConPos As String = Cartera.Replace("WHERE a.flag_pos = 'N'", "WHERE 1 = 1").Replace("COALESCE(m.cobrado, 0)",
+    ''' <summary>The receivables: CarteraGuardada with a credit note's amounts and collections (stored positive; documento.flag_notacredito) negative,
+    ''' a credit against the customer's debts.</summary>
+    Friend Shared ReadOnly Cartera As String = CarteraGuardada.Replace("a.importe_", "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END * a.importe_").Replace(
+        "COALESCE(m.cobrado, 0)", "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END * COALESCE(m.cobrado, 0)")
+
+    ''' <summary>CarteraGuardada with the POS documents (flag_pos 'S') too, paid as their importe_acuenta says (their payments at the register).</summary>
+    Private Shared ReadOnly CarteraConPos As String = CarteraGuardada.Replace("WHERE a.flag_pos = 'N'", "WHERE 1 = 1").Replace("COALESCE(m.cobrado, 0)",
         "CASE WHEN a.flag_pos = 'S' THEN a.importe_acuenta ELSE COALESCE(m.cobrado, 0) END")
 
-    ''' <summary>CarteraConPos with a wholesale credit note's amounts (stored positive; documento.flag_notacredito) negative, as the POS ones are stored.</summary>
-    Private Shared ReadOnly CarteraFirmada As String = CarteraConPos.Replace("a.importe_", "CASE WHEN a.flag_pos = 'N' AND c.flag_notacredito = 'S' THEN -1 ELSE 1 END * a.importe_")
+    ''' <summary>CarteraConPos with a wholesale credit note's amounts and collections (stored positive; documento.flag_notacredito) negative, as the POS ones are stored.</summary>
+    Private Shared ReadOnly CarteraFirmada As String = CarteraConPos.Replace("a.importe_", "CASE WHEN a.flag_pos = 'N' AND c.flag_notacredito = 'S' THEN -1 ELSE 1 END * a.importe_").Replace(
+        "COALESCE(m.cobrado, 0)", "CASE WHEN a.flag_pos = 'N' AND c.flag_notacredito = 'S' THEN -1 ELSE 1 END * COALESCE(m.cobrado, 0)")
 
     ''' <summary>CarteraConPos with a POS credit note's amounts (stored negative; its flag_notacredito) positive, as posting reads a wholesale one.</summary>
     Private Shared ReadOnly CarteraContable As String = CarteraConPos.Replace("a.importe_", "CASE WHEN a.flag_pos = 'S' AND a.flag_notacredito = 'S' THEN -1 ELSE 1 END * a.importe_")
@@ -63,8 +69,8 @@ Public Class Documento_Transaccion_BL
     ''' porc_impuesto, the branch's centro_costo, idvoucher_cobranza (of its collections, else of its register's payments) and its number
     ''' (cobranza), flag_periodo_cerrado (the sales book's period of the document is
     ''' closed; no points are paid on these documents); ok is the unticked Boolean mark of the lists that pick documents. Pos lists the
-    ''' POS sales too, as Reg. Doc. Ventas and Contabilizar Ventas do (they open and post them); the receivables leave it unset. Firmado (Reg. Doc. Ventas'
-    ''' list) gives a wholesale credit note's amounts negative, a credit against the customer; posting reads them positive, a POS note's too.</summary>
+    ''' POS sales too, as Reg. Doc. Ventas and Contabilizar Ventas do (they open and post them); the receivables leave it unset. The receivables and Firmado (Reg. Doc. Ventas'
+    ''' list) give a wholesale credit note's amounts negative, a credit against the customer; posting reads them positive, a POS note's too.</summary>
     Public Shared Function Listar_Todos_Cabecera(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String, Optional ByVal FechaCorte As Object = Nothing,
                                                  Optional ByVal Cancelados As Boolean = False, Optional ByVal Con_Saldo As Boolean = False, Optional ByVal Todos As Boolean = False,
                                                  Optional ByVal Cabecera As Boolean = True, Optional ByVal Detallado As Boolean = False, Optional ByVal Pos As Boolean = False,
@@ -153,7 +159,8 @@ Public Class Documento_Transaccion_BL
                                          "@d", CStr(Codigo_Documento), "@s", CInt(Val(If(Numero_Serie, 0))), "@n", CInt(Val(If(Numero_Documento, 0)))), 0)))
     End Function
 
-    ''' <summary>Records the document with its lines and collections (and the stock exit, when a kardex is given); returns its id.</summary>
+    ''' <summary>Records the document with its lines and collections (and the stock exit, when a kardex is given), a credit note marked as one
+    ''' (flag_notacredito, as the register marks its own); returns its id.</summary>
     Public Shared Function Nuevo(ByVal BE As Documento_Transaccion_BE, Optional ByVal BE_Vou As Voucher_BE = Nothing, Optional ByVal BE_Kardex As Kardex_BE = Nothing,
                                  Optional ByVal BEMovimientos As List(Of Documento_Transaccion_BE.MovimientoBE) = Nothing, Optional ByVal BE_Kardex2 As Object = Nothing,
                                  Optional ByVal Otro As Object = Nothing) As Integer
@@ -171,12 +178,12 @@ Public Class Documento_Transaccion_BL
                 "fecha_vencimiento, idpersona, tipo_persona, nombre, identidad, tipo_identidad_sunat, direccion, direccion_entrega, codigo_moneda, tipo_cambio, codigo_forpag, " &
                 "porcentaje_impuesto, importe_subtotal, importe_impuesto, importe_descuento, importe_inafecto, importe_total, porcentaje_descuento, codigo_estado, codigo_banco, cuenta_banco, " &
                 "idvendedor, documento_ref, idtransaccion_referencia, glosa, comentario, idvoucher, iddistribucion, idproyecto, numero_unico, flag_afecta_inventario, flag_consignacion, " &
-                "flag_pos, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria, autorizacion, numero_establecimiento, numero_punto_emision, fecha_entrega, flag_precio_imponible, importe_afecto, importe_transporte, " &
+                "flag_pos, flag_notacredito, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria, autorizacion, numero_establecimiento, numero_punto_emision, fecha_entrega, flag_precio_imponible, importe_afecto, importe_transporte, " &
                 "flagventainafecta, flagtransferenciagratuita, codigo_motivo, idmovimiento, modo_impresion, referencia, flag_igv_diferido, porc_percepcion, idpromocion, idcanal) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
                 "@doc, @Fecha_Documento, @Fecha_Vencimiento, @IdPersona, @Tipo_Persona, @Nombre, @RucCliente, @Tipo_Identidad_Sunat, @Direccion, @Direccion_Entrega, @Codigo_Moneda, " &
                 "@Tipo_Cambio, @Codigo_ForPag, @Porc_Impuesto, @Importe_SubTotal, @Importe_IGV, @Importe_Descuento, @Importe_Inafecto, @Importe_Total, @Porc_Descuento, @Codigo_Estado, " &
                 "@Codigo_Banco, @Cuenta_Banco, @IdVendedor, @Documento_Referencia, @IdTransaccion_Origen, @Glosa, @Comentario, @IdVoucher, @IdDistribucion, @IdProyecto, @Numero_Unico, " &
-                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria, @Autorizacion, @Numero_Establecimiento, @Numero_Punto_Emision, " &
+                "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', (SELECT COALESCE(MAX(flag_notacredito), 'N') FROM documento WHERE codigo_documento = @Codigo_Documento), 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria, @Autorizacion, @Numero_Establecimiento, @Numero_Punto_Emision, " &
                 "@Fecha_Entrega, @Flag_Precio_Imponible, @Importe_SubTotal, @Importe_transporte, @FlagVentaInafecta, @FlagTransferenciaGratuita, @Codigo_motivo, @Idmovimiento, @modo_impresion, " &
                 "@Referencia, @Flag_IGV_Diferido, @porc_percepcion, @idpromocion, @idcanal)",
                 Datos.DeBE(BE, "@doc", Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
@@ -203,7 +210,7 @@ Public Class Documento_Transaccion_BL
         Dim id = Nuevo(BE, BE_Vou, BE_Kardex, BEMovimientos)
         If EnvioMQ IsNot Nothing AndAlso id > 0 Then
             Dim ds As New DataSet("documento")
-            ds.Tables.Add(Datos.Tabla(Cartera & " AND a.idtransaccion = @id) a", "@id", id)) : ds.Tables(0).TableName = "cabecera"
+            ds.Tables.Add(Datos.Tabla(CarteraGuardada & " AND a.idtransaccion = @id) a", "@id", id)) : ds.Tables(0).TableName = "cabecera"
             ds.Tables.Add(Listar_Todos_Detalles(id)) : ds.Tables(1).TableName = "detalle"
             Kardex_BL.Encolar("DOCUMENTO_VENTA", ds.GetXml(), CStr(id))
             Datos.Ejecutar("UPDATE cabecera_documento SET flag_enviado = 'S' WHERE idtransaccion = @id", "@id", id)
@@ -471,7 +478,7 @@ Public Class Documento_Transaccion_BL
     ''' <summary>The printed invoice: tables Cabecera and Detalle of the document.</summary>
     Public Shared Function ImprimirFacturaElectronica(ByVal BE As Documento_Transaccion_BE) As DataSet
         Dim ds As New DataSet
-        Dim c = Datos.Tabla(Cartera & " AND a.idtransaccion = @id) a", "@id", BE.IdTransaccion)
+        Dim c = Datos.Tabla(CarteraGuardada & " AND a.idtransaccion = @id) a", "@id", BE.IdTransaccion)
         c.TableName = "Cabecera"
         Dim d = Listar_Todos_Detalles(BE.IdTransaccion)
         d.TableName = "Detalle"

@@ -11,9 +11,9 @@ Public Class PantallasFinanzasTests
     End Sub
 
     ''' <summary>A credit invoice (30 days; or the document given) of one line for the amount, as Reg. Doc. Ventas saves it.</summary>
-    Private Shared Function VentaAlCredito(importe As Decimal, Optional persona As Integer = 3, Optional documento As String = "001") As Documento_Transaccion_BE
+    Private Shared Function VentaAlCredito(importe As Decimal, Optional persona As Integer = 3, Optional documento As String = "001", Optional igv As Decimal = 0) As Documento_Transaccion_BE
         Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = documento, .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
-            .IdPersona = persona, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe,
+            .IdPersona = persona, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe, .Importe_IGV = igv, .Importe_SubTotal = importe - igv,
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
             .Precio_Unitario = importe, .Importe_Total = importe}})}
         Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
@@ -36,6 +36,22 @@ Public Class PantallasFinanzasTests
         End Using
         ' Punto de Venta's Reg. Doc. Ventas (83, TipoNotaCredito) lists it as a credit too, as it lists the POS notes.
         Assert.Equal(-387.9D, CDec(Documento_Transaccion_BL.traerTiposNC(Nothing, Nothing, "a.idtransaccion=" & nota.IdTransaccion).Rows(0)("importe_total_soles")))
+    End Sub
+
+    ''' <summary>Estado de Cuentas x Cobrar (298, its menu row): a credit note (003) reads as a credit, amounts and balance, so the customer's
+    ''' balance nets its invoice less its note.</summary>
+    <Fact>
+    Public Sub EstadoDeCuentaLeeLaNotaDeCreditoComoAbono()
+        Dim factura = VentaAlCredito(567.7D), nota = VentaAlCredito(298D, documento:="003")
+        Using principal As New Principal
+            principal.Show()
+            Dim lista As Con_Estado_Cuenta_x_Cobrar = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Con_Estado_Cuenta_x_Cobrar"))
+            lista.Actualizar()
+            Terminado(Ctl(lista, "BackgroundWorker1"))
+            Dim filas = DirectCast(Ctl(lista, "GridControl2").DataSource, DataTable).Select("idtransaccion IN (" & factura.IdTransaccion & ", " & nota.IdTransaccion & ")", "idtransaccion")
+            Assert.Equal({567.7D, -298D}, filas.Select(Function(f) CDec(f("importe_total"))))
+            Assert.Equal(269.7D, filas.Sum(Function(f) CDec(f("saldo"))))
+        End Using
     End Sub
 
     ''' <summary>Compensación (293), No Registrado: a Haber line comes back negative, so it cancels a Debe line of the same amount.</summary>
@@ -242,19 +258,25 @@ Public Class PantallasFinanzasTests
         Assert.StartsWith(Ejecutar("SELECT codigo_libro FROM voucher WHERE idvoucher = @v", "@v", fila("idvoucher_cobranza")) & "-", CStr(fila("cobranza")))
     End Sub
 
-    ''' <summary>Contabilizar Ventas (318) posts a ticket credit note (069, stored negative as the POS note screen saves it) on its own amounts,
-    ''' the receivable to the credit and its tax and revenue to the debit, balanced.</summary>
+    ''' <summary>Contabilizar Ventas (318) posts a ticket credit note (069, stored negative as the POS note screen saves it) and a Reg. Doc. Ventas one
+    ''' (003, stored positive) on their own amounts, the receivable to the credit and its tax and revenue to the debit, balanced in soles and dollars.</summary>
     <Fact>
-    Public Sub NotaDeCreditoDeTicketSeContabilizaCuadrada()
-        Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nota(-89.9D, "069"), Nothing, Nothing)
+    Public Sub NotaDeCreditoSeContabilizaCuadrada()
+        Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nota(-89.9D, "069"), Nothing, Nothing), nota = VentaAlCredito(298D, documento:="003", igv:=45.46D)
         Using F As New ContabilizarVentas
             F.Show()
             F.actualizar_inicio() : F.actualizar_fin()
-            DirectCast(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion=" & id)(0)("ok") = True
+            For Each r As DataRow In DirectCast(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion IN (" & id & ", " & nota.IdTransaccion & ")")
+                r("ok") = True
+            Next
             F.voucherInicio()
         End Using
-        Assert.Equal("D 40111 13.71, D 7011 76.19, H 1212 89.90", Ejecutar("SELECT string_agg(v.dh || ' ' || v.cuenta || ' ' || v.importe_soles, ', ' ORDER BY v.dh, v.cuenta) " &
-                                                                        "FROM voucher_detalle v JOIN cabecera_documento c ON c.idvoucher = v.idvoucher WHERE c.idtransaccion = @t", "@t", id))
+        Dim Asiento = Function(t As Integer) CStr(Ejecutar("SELECT string_agg(v.dh || ' ' || v.cuenta || ' ' || v.importe_soles, ', ' ORDER BY v.dh, v.cuenta) " &
+                                                           "FROM voucher_detalle v JOIN cabecera_documento c ON c.idvoucher = v.idvoucher WHERE c.idtransaccion = @t", "@t", t))
+        Assert.Equal("D 40111 13.71, D 7011 76.19, H 1212 89.90", Asiento(id))
+        Assert.Equal("D 40111 45.46, D 7011 252.54, H 1212 298.00", Asiento(nota.IdTransaccion))
+        ' In dollars 12.12 + 67.34 against 79.47: the revenue line takes the cent, so the voucher balances.
+        Assert.Equal("N", CStr(Ejecutar("SELECT v.asiento_descuadrado FROM voucher v JOIN cabecera_documento c ON c.idvoucher = v.idvoucher WHERE c.idtransaccion = @t", "@t", nota.IdTransaccion)))
     End Sub
 
     ''' <summary>Contabilizar Ventas (318, its menu row): point-of-sale sales paid VISA and cash, and MASTERCARD, post each card line on its card's
@@ -370,15 +392,15 @@ Public Class PantallasFinanzasTests
         Assert.Equal(80D, PorCobrar(doc).Value)
     End Sub
 
-    ''' <summary>A credit of one letter (numero) of 40.00 due in 15 days that cancels the invoice doc, as Letras x Cobrar (307) saves it.</summary>
-    Private Shared Function CreditoDeUnaLetra(doc As Documento_Transaccion_BE, glosa As String, numero As Integer) As Integer
+    ''' <summary>A credit of one letter (numero) of 40.00 due in 15 days that cancels the invoice doc (less the credit note given), as Letras x Cobrar (307) saves it.</summary>
+    Private Shared Function CreditoDeUnaLetra(doc As Documento_Transaccion_BE, glosa As String, numero As Integer, Optional nota As Documento_Transaccion_BE = Nothing) As Integer
         Dim letra As New Documento_Transaccion_BE With {.Codigo_Documento = Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar"), .Numero_Serie = 1,
             .Numero_Documento = numero, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(15), .IdPersona = 15, .Tipo_Persona = 1, .Codigo_Moneda = "01",
             .Tipo_Cambio = 3.75D, .Importe_Total = 40D, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)}
         Return Credito_BL.Nuevo(New Credito_BE With {.Fecha = Today, .Importe = 40D, .Tipo_Cambio = 3.75D, .Glosa = glosa, .Codigo_Moneda = "01",
             .IdPersona = 15, .Tipo_Persona = 1, .Detalles = New List(Of Credito_BE.DetalleBE)}, Nothing, Nothing, New List(Of Documento_Transaccion_BE) From {letra},
-            New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = doc.IdTransaccion, .fecha = Today,
-            .codigo_moneda = "01", .importe = 40D, .importe_mn = 40D, .importe_me = 10.67D, .tipo_cambio = 3.75D}})
+            (From d In {doc, nota} Where d IsNot Nothing Select New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = d.IdTransaccion, .fecha = Today,
+            .codigo_moneda = "01", .importe = d.Importe_Total, .importe_mn = d.Importe_Total, .importe_me = Math.Round(d.Importe_Total / 3.75D, 2), .tipo_cambio = 3.75D}).ToList())
     End Function
 
     ''' <summary>Grabar of the credit opened again: the voucher's print dialog that follows the save is closed without printing.</summary>
@@ -394,18 +416,21 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
-    ''' <summary>Letras x Cobrar (307): a credit opened again and saved updates its letter (it is not issued again) and keeps the invoice it cancels
-    ''' settled in Facturación (299).</summary>
+    ''' <summary>Letras x Cobrar (307): a credit opened again shows its total, the invoice less the credit note it takes, and saved updates its letter
+    ''' (it is not issued again) and keeps the invoice it cancels settled in Facturación (299), its note in Reg. Doc. Ventas.</summary>
     <Fact>
     Public Sub CreditoReabiertoConservaSuLetra()
-        Dim doc = VentaAlCredito(40D, 15)
-        Dim id = CreditoDeUnaLetra(doc, "CREDITO REABIERTO", 62)
+        Dim doc = VentaAlCredito(60D, 15), nota = VentaAlCredito(20D, 15, "003")
+        Dim id = CreditoDeUnaLetra(doc, "CREDITO REABIERTO", 62, nota)
         Using F As New Tran_Documento_Letra_X_Cobrar_Edit With {.Id_Registro = id, .Padre = New Tran_Documento_Letra_X_Cobrar}
             F.Show()
+            Assert.Equal(40D, CDec(Ctl(F, "txtTotal").EditValue))
             GrabarCredito(F)
         End Using
         Assert.Equal(1L, CLng(Ejecutar("SELECT COUNT(*) FROM credito_documento WHERE idcredito = @c", "@c", id)))
         Assert.Null(PorCobrar(doc))
+        ' Reg. Doc. Ventas (51) reads the note settled by the credit.
+        Assert.Equal(0D, CDec(Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & nota.IdTransaccion, Pos:=True, Firmado:=True).Rows(0)("saldo")))
     End Sub
 
     ''' <summary>Letras x Cobrar (307): a credit opened again and split into two letters is saved with a voucher of its two letters as the screen
