@@ -42,19 +42,24 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>The receivables: CarteraGuardada with a credit note's amounts and collections (stored positive; documento.flag_notacredito) negative,
     ''' a credit against the customer's debts.</summary>
-    Friend Shared ReadOnly Cartera As String = CarteraGuardada.Replace("a.importe_", "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END * a.importe_").Replace(
-        "COALESCE(m.cobrado, 0)", "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END * COALESCE(m.cobrado, 0)")
+    Friend Shared ReadOnly Cartera As String = Negativa(CarteraGuardada, "c.flag_notacredito = 'S'")
+
+    ''' <summary>The list with the amounts and collections of the documents the condition gives negative (each amount column and
+    ''' the collections, COALESCE(m.cobrado, 0), times -1).</summary>
+    Private Shared Function Negativa(ByVal Lista As String, ByVal Condicion As String) As String
+        Dim signo = "CASE WHEN " & Condicion & " THEN -1 ELSE 1 END * "
+        Return Lista.Replace("a.importe_", signo & "a.importe_").Replace("COALESCE(m.cobrado, 0)", signo & "COALESCE(m.cobrado, 0)")
+    End Function
 
     ''' <summary>CarteraGuardada with the POS documents (flag_pos 'S') too, paid as their importe_acuenta says (their payments at the register).</summary>
     Private Shared ReadOnly CarteraConPos As String = CarteraGuardada.Replace("WHERE a.flag_pos = 'N'", "WHERE 1 = 1").Replace("COALESCE(m.cobrado, 0)",
         "CASE WHEN a.flag_pos = 'S' THEN a.importe_acuenta ELSE COALESCE(m.cobrado, 0) END")
 
     ''' <summary>CarteraConPos with a wholesale credit note's amounts and collections (stored positive; documento.flag_notacredito) negative, as the POS ones are stored.</summary>
-    Private Shared ReadOnly CarteraFirmada As String = CarteraConPos.Replace("a.importe_", "CASE WHEN a.flag_pos = 'N' AND c.flag_notacredito = 'S' THEN -1 ELSE 1 END * a.importe_").Replace(
-        "COALESCE(m.cobrado, 0)", "CASE WHEN a.flag_pos = 'N' AND c.flag_notacredito = 'S' THEN -1 ELSE 1 END * COALESCE(m.cobrado, 0)")
+    Private Shared ReadOnly CarteraFirmada As String = Negativa(CarteraConPos, "a.flag_pos = 'N' AND c.flag_notacredito = 'S'")
 
     ''' <summary>CarteraConPos with a POS credit note's amounts (stored negative; its flag_notacredito) positive, as posting reads a wholesale one.</summary>
-    Private Shared ReadOnly CarteraContable As String = CarteraConPos.Replace("a.importe_", "CASE WHEN a.flag_pos = 'S' AND a.flag_notacredito = 'S' THEN -1 ELSE 1 END * a.importe_")
+    Private Shared ReadOnly CarteraContable As String = Negativa(CarteraConPos, "a.flag_pos = 'S' AND a.flag_notacredito = 'S'")
 
     Private Const Movimientos As String = "SELECT a.idtransaccion, a.movimiento, a.fecha, a.fecha_cobranza, a.codigo_forma_pagoventa, f.forma_pagoventa AS forma_pago, a.codigo_moneda, " &
         "a.importe, a.importe_mn, a.importe_me, a.importe_mn AS importe_soles, a.importe_me AS importe_dolares, a.tipo_cambio, a.importe_retenido, a.codigo_banco, a.cuenta_banco, " &
