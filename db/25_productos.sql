@@ -92,9 +92,11 @@ CREATE TABLE mb_demo.orden_desarrollo_talla_color (idod int NOT NULL, idcolor in
     PRIMARY KEY (idod, idcolor, idtalla));
 
 INSERT INTO mb_demo.unidad_medida (codigo_unimed, unidad_medida, abreviado, codigo_tributario, flag_predeterminado) VALUES
-    ('01', 'UNIDAD', 'UND', 'NIU', 'S'), ('02', 'KILOGRAMO', 'KG', 'KGM', 'N'), ('03', 'METRO', 'MT', 'MTR', 'N'), ('04', 'CAJA', 'CJA', 'BX', 'N');
+    ('01', 'UNIDAD', 'UND', 'NIU', 'S'), ('02', 'KILOGRAMO', 'KG', 'KGM', 'N'), ('03', 'METRO', 'MT', 'MTR', 'N'), ('04', 'CAJA', 'CJA', 'BX', 'N'),
+    ('05', 'BOTELLA', 'BOT', 'BO', 'N');
 INSERT INTO mb_demo.unidad_medida_detalle (codigo_unimed, codigo_presentacion, presentacion, abreviado, factor_alm_dividir_entre, factor_alm_multiplica_por, flag_predeterminado) VALUES
-    ('01', 1, 'UNIDAD', 'UND', 1, 1, 'S'), ('04', 1, 'CAJA X 12', 'CJA12', 1, 12, 'S'), ('02', 1, 'KILOGRAMO', 'KG', 1, 1, 'S'), ('03', 1, 'METRO', 'MT', 1, 1, 'S');
+    ('01', 1, 'UNIDAD', 'UND', 1, 1, 'S'), ('04', 1, 'CAJA X 12', 'CJA12', 1, 12, 'S'), ('02', 1, 'KILOGRAMO', 'KG', 1, 1, 'S'), ('03', 1, 'METRO', 'MT', 1, 1, 'S'),
+    ('05', 1, 'BOTELLA', 'BOT', 1, 1, 'S'), ('05', 2, 'CAJA X 12', 'CJA12', 1, 12, 'N');
 INSERT INTO mb_demo.tipo_producto (tipo_producto, descripcion) VALUES (1, 'MERCADERIA'), (2, 'PRODUCTO TERMINADO'), (3, 'MATERIA PRIMA'),
     (4, 'SUMINISTRO'), (5, 'SERVICIO'), (6, 'ENVASE');
 INSERT INTO mb_demo.familia_segmento_sunat (idsegmento_sunat, codigo_segmento, segmento_sunat) VALUES (1, '53', 'ROPA, MALETAS Y PRODUCTOS DE ASEO PERSONAL');
@@ -132,6 +134,11 @@ INSERT INTO mb_demo.producto (codigo_producto, producto, nombre_producto, abrevi
     codigo_marca, flag_padre, secuencia_producto, codigotemporada, idcoleccion, categoria, linea, sublinea, grupo, marca, unidad_medida, temporada, coleccion, origen, precio)
     VALUES ('10001000', 'JEAN CLASICO', 'JEAN CLASICO', 'JEAN CLASICO', '01', 1, 1, 1, 1, 1, 'S', 0, 1, 1, 'ROPA', 'PANTALONES', 'JEANS', 'CLASICO', 'TELVIZO',
     'UNIDAD', 'VERANO', 'BASICA', 'NACIONAL', 89.90) ON CONFLICT DO NOTHING;
+-- A product sold in bottles and boxes of 12 (unit 05), whose boxes the distribution records count (producto.factor, comision per box).
+INSERT INTO mb_demo.producto (codigo_producto, producto, nombre_producto, abreviado, codigo_unimed, codigo_categoria, codigo_linea, codigo_sublinea, codigo_marca,
+    codigo_barras, secuencia_producto, categoria, linea, sublinea, marca, unidad_medida, origen, factor, comision, precio)
+    VALUES ('3000100001', 'AGUA MINERAL 625 ML', 'AGUA MINERAL', 'AGUA 625', '05', 2, 1, 1, 2, '7750000000042', 1, 'CALZADO', 'ZAPATILLAS', 'URBANAS', 'GENERICA',
+    'BOTELLA', 'NACIONAL', 12, 1.5, 2.50);
 INSERT INTO mb_demo.producto_caracteristica (codigo_producto, idcaracteristica, iditem) VALUES ('1000100001', 17, 1), ('1000100001', 18, 3), ('1000100002', 17, 2), ('1000100002', 18, 4);
 -- The demo's opening stock: 1,000 units of each product sold at the registers, in the main warehouse and the store, as one opening
 -- entry each (kardex) and their running balances (almacen_saldo), which the registers' stock checks read.
@@ -140,7 +147,7 @@ WITH k AS (INSERT INTO mb_demo.kardex (idempresa, idalmacen, codigo_documento, f
            RETURNING idkardex)
 INSERT INTO mb_demo.detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, precio_unitario, costo_movimiento, costo_movimientod)
     SELECT k.idkardex, ROW_NUMBER() OVER (PARTITION BY k.idkardex ORDER BY p.codigo_producto), p.codigo_producto, p.codigo_unimed, 1000, 10, 10000, 10000 / 3.75
-    FROM k CROSS JOIN mb_demo.producto p WHERE p.codigo_producto IN ('1000100001', '1000100002', '2000100001');
+    FROM k CROSS JOIN mb_demo.producto p WHERE p.codigo_producto IN ('1000100001', '1000100002', '2000100001', '3000100001');
 INSERT INTO mb_demo.almacen_saldo (idalmacen, codigo_producto, saldo, fecha)
-    SELECT a, p, 1000, timestamp '2025-01-01' FROM unnest(ARRAY[1, 2]) a CROSS JOIN unnest(ARRAY['1000100001', '1000100002', '2000100001']) p
+    SELECT a, p, 1000, timestamp '2025-01-01' FROM unnest(ARRAY[1, 2]) a CROSS JOIN unnest(ARRAY['1000100001', '1000100002', '2000100001', '3000100001']) p
     ON CONFLICT (idalmacen, codigo_producto) DO UPDATE SET saldo = mb_demo.almacen_saldo.saldo + EXCLUDED.saldo;

@@ -314,9 +314,16 @@ Public Class Documento_Transaccion_BL
         End Using
     End Function
 
+    ''' <summary>The live movements (collections, refinancing) of the letters of the credit IdTransaccion (credito_documento), as Reg. Letras x Cobrar
+    ''' asks it with the credit's id to lock a credit so used; Movimiento (not 0) one movement number.</summary>
     Public Shared Function Contar_Registro_Movimientos(ByVal Movimiento As Object, ByVal IdTransaccion As Object) As Integer
-        Return CInt(Datos.Escalar("SELECT COUNT(*) FROM movimiento_documento WHERE idtransaccion = @id AND codigo_estado <> '05' AND (@m = 0 OR movimiento = @m)",
-                                  "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0)))))
+        Return CInt(Datos.Escalar("SELECT COUNT(*) FROM movimiento_documento m JOIN credito_documento cd ON cd.idtransaccion = m.idtransaccion WHERE cd.idcredito = @id " &
+                                  "AND m.codigo_estado <> '05' AND (@m = 0 OR m.movimiento = @m)", "@id", CInt(Val(If(IdTransaccion, 0))), "@m", CInt(Val(If(Movimiento, 0)))))
+    End Function
+
+    ''' <summary>The document's live collections.</summary>
+    Private Shared Function Cobranzas(ByVal IdTransaccion As Integer) As Integer
+        Return CInt(Datos.Escalar("SELECT COUNT(*) FROM movimiento_documento WHERE idtransaccion = @id AND codigo_estado <> '05'", "@id", IdTransaccion))
     End Function
 
     ''' <summary>The same from a list screen, which gives the id and the audit trail only.</summary>
@@ -333,7 +340,7 @@ Public Class Documento_Transaccion_BL
     Public Shared Function Anula(ByVal IdTransaccion As Object, ByVal IdAuditoria As Object, ByVal Doc As Object, ByVal IdVoucher As Object, ByVal IdAuditoria_Vou As Object,
                                  ByVal IdKardex As Object, ByVal IdAuditoria_Kardex As Object, ByVal Opcion As Object, ByVal Motivo As Object) As Boolean
         Dim id = CInt(Val(If(IdTransaccion, 0)))
-        If Contar_Registro_Movimientos(0, id) > 0 AndAlso CInt(Val(If(Opcion, 0))) = 0 Then Return False
+        If Cobranzas(id) > 0 AndAlso CInt(Val(If(Opcion, 0))) = 0 Then Return False
         Using l As New Datos.Lote()
             Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULACION", CStr(If(Motivo, "")))
             If CStr(l.Escalar("SELECT codigo_estado FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)) <> "05" Then Servir(l, id, -1)
@@ -349,7 +356,7 @@ Public Class Documento_Transaccion_BL
     ''' <summary>Deletes a document never used (no collections): its lines, its stock movement.</summary>
     Public Shared Function Elimina(ByVal IdTransaccion As Object, ByVal IdVoucher As Object, ByVal IdKardex As Object) As Boolean
         Dim id = CInt(Val(If(IdTransaccion, 0)))
-        If Contar_Registro_Movimientos(0, id) > 0 Then Return False
+        If Cobranzas(id) > 0 Then Return False
         Using l As New Datos.Lote()
             If CStr(l.Escalar("SELECT codigo_estado FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)) <> "05" Then Servir(l, id, -1)
             l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", id)
@@ -407,35 +414,38 @@ Public Class Documento_Transaccion_BL
     ''' <summary>The kind of sale that the statements print (CONTADO, CREDITO, PROMOCION): every credit term, and a letter of exchange (no payment form), is CREDITO.</summary>
     Private Const FormaPagoCuenta As String = "CASE WHEN a.forma_pago IS NULL OR a.forma_pago LIKE 'CREDITO%' THEN 'CREDITO' ELSE a.forma_pago END AS forma_pago"
 
-    ''' <summary>Each document of the period with each of its collections (one row per collection, or one without any).</summary>
+    ''' <summary>Each document of the period with each of its collections (one row per collection, or one without any), each in the document's currency
+    ''' as the receivables count it (a credit note's negative), so a document's collections add up to its total less its balance.</summary>
     Private Shared Function EstadoCuenta(ByVal Quien As String, ByVal Id As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.idtransaccion, a.documento, a.fecha_documento, a.persona, a.vendedor, " & FormaPagoCuenta & ", a.importe_total, a.estado, a.saldo, mv.fecha_cobranza, " &
-            "mv.importe AS importe_acuenta, mv.documento_referencia AS recibo_cobranza FROM (" & Cartera & " AND " & Quien & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
-            Datos.Filtro(Filtro) & ") a) a LEFT JOIN movimiento_documento mv ON mv.idtransaccion = a.idtransaccion AND mv.codigo_estado <> '05' ORDER BY a.fecha_documento, a.idtransaccion, mv.movimiento",
+            "CASE WHEN dc.flag_notacredito = 'S' THEN -1 ELSE 1 END * CASE WHEN a.codigo_moneda = '02' THEN mv.importe_me ELSE mv.importe_mn END AS importe_acuenta, " &
+            "mv.documento_referencia AS recibo_cobranza FROM (" & Cartera & " AND " & Quien & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
+            Datos.Filtro(Filtro) & ") a) a LEFT JOIN documento dc ON dc.codigo_documento = a.codigo_documento " &
+            "LEFT JOIN movimiento_documento mv ON mv.idtransaccion = a.idtransaccion AND mv.codigo_estado <> '05' ORDER BY a.fecha_documento, a.idtransaccion, mv.movimiento",
             "@id", CInt(Val(If(Id, 0))), "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
-    ''' <summary>The seller's sales of the period per product (point of sale and wholesale; credit notes take away): units and amounts sold cash (contado),
-    ''' on credit and free (promocion), and the product's commission per unit (producto.comision).</summary>
+    ''' <summary>The seller's sales of the period per product (point of sale and wholesale; credit notes take away, their amounts stored negative
+    ''' by the register, positive by Reg. Doc. Ventas): units and amounts sold cash (contado), on credit and free (promocion), the product's
+    ''' commission per unit (producto.comision) and its units per box (producto.factor).</summary>
     Public Shared Function ComisionesPorVendedorPorFechas(ByVal IdVendedor As Object, ByVal FechaIni As Date, ByVal FechaFin As Date) As DataTable
         Const Contado = "l.importe_total <> 0 AND COALESCE(f.nro_dias, 0) = 0", Credito = "l.importe_total <> 0 AND f.nro_dias > 0"
-        Return Datos.Tabla("SELECT l.codigo_producto, p.producto, p.codigo_unimed, u.unidad_medida, p.comision, " &
+        Const Importe = "CASE WHEN s.signo = -1 AND l.importe_total > 0 THEN -1 ELSE 1 END * l.importe_total"
+        Return Datos.Tabla("SELECT l.codigo_producto, p.producto, p.codigo_unimed, u.unidad_medida, p.comision, p.factor, " &
             "SUM(CASE WHEN " & Contado & " THEN s.signo * l.cantidad ELSE 0 END) AS cantidad_contado, SUM(CASE WHEN " & Credito & " THEN s.signo * l.cantidad ELSE 0 END) AS cantidad_credito, " &
             "SUM(s.signo * (CASE WHEN l.importe_total = 0 THEN l.cantidad ELSE 0 END + COALESCE(l.cantidad_regalo, 0))) AS cantidad_promocion, " &
-            "SUM(s.signo * (l.cantidad + COALESCE(l.cantidad_regalo, 0))) AS cantidad_total, SUM(CASE WHEN " & Contado & " THEN l.importe_total ELSE 0 END) AS importe_contado, " &
-            "SUM(CASE WHEN " & Credito & " THEN l.importe_total ELSE 0 END) AS importe_credito, CAST(0 AS numeric(18,2)) AS importe_promocion, SUM(l.importe_total) AS importe_total " &
+            "SUM(s.signo * (l.cantidad + COALESCE(l.cantidad_regalo, 0))) AS cantidad_total, SUM(CASE WHEN " & Contado & " THEN " & Importe & " ELSE 0 END) AS importe_contado, " &
+            "SUM(CASE WHEN " & Credito & " THEN " & Importe & " ELSE 0 END) AS importe_credito, CAST(0 AS numeric(18,2)) AS importe_promocion, SUM(" & Importe & ") AS importe_total " &
             "FROM cabecera_documento c JOIN (SELECT codigo_documento, CASE WHEN flag_notacredito = 'S' THEN -1 ELSE 1 END AS signo FROM documento WHERE flag_venta = 'S') s " &
             "ON s.codigo_documento = c.codigo_documento JOIN detalle_documento l ON l.idtransaccion = c.idtransaccion LEFT JOIN forma_pago f ON f.codigo_forpag = c.codigo_forpag " &
             "LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto LEFT JOIN unidad_medida u ON u.codigo_unimed = p.codigo_unimed WHERE c.codigo_estado <> '05' " &
-            "AND (@v = 0 OR c.idvendedor = @v) AND CAST(c.fecha_documento AS date) BETWEEN @ini AND @fin GROUP BY l.codigo_producto, p.producto, p.codigo_unimed, u.unidad_medida, p.comision " &
+            "AND (@v = 0 OR c.idvendedor = @v) AND CAST(c.fecha_documento AS date) BETWEEN @ini AND @fin GROUP BY l.codigo_producto, p.producto, p.codigo_unimed, u.unidad_medida, p.comision, p.factor " &
             "ORDER BY p.producto", "@v", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni.Date, "@fin", FechaFin.Date)
     End Function
 
-    ''' <summary>Per customer of the seller: documents, amount sold and collected in the period.</summary>
+    ''' <summary>Record de Cliente's list: the seller's record per product of the period, as ComisionesPorVendedorPorFechas gives it.</summary>
     Public Shared Function recordPorClientesPorFechas(ByVal IdVendedor As Object, ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
-        Return Datos.Tabla("SELECT a.idpersona, a.persona, a.numero_identidad, COUNT(*) AS documentos, SUM(a.importe_total) AS importe_total, SUM(a.importe_acuenta) AS importe_acuenta, " &
-            "SUM(a.saldo) AS saldo FROM (" & Cartera & " AND a.codigo_estado <> '05' AND (@v = 0 OR a.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
-            ") a) a GROUP BY a.idpersona, a.persona, a.numero_identidad ORDER BY SUM(a.importe_total) DESC", "@v", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni, "@fin", FechaFin)
+        Return ComisionesPorVendedorPorFechas(IdVendedor, CDate(FechaIni), CDate(FechaFin))
     End Function
 
     ''' <summary>The route's sales to liquidate; Filtro is given SQL over a (document) and j (its distribution order).</summary>

@@ -1,7 +1,10 @@
 ''' <summary>Sales analyses (pivot screens DM*): every line sold of a product (a letter's lines hold none), with its product's brand (g), category (f), line (h), season (x) and
 ''' branch (d, j) at hand, so that the screens' given filter texts apply; credit notes count negative (factor -1 on their quantities and
-''' cost; their amounts are stored negative).</summary>
+''' cost; their amounts negative whichever way they are stored: the register's negative, Reg. Doc. Ventas' positive).</summary>
 Public Class VentasBI_BL
+
+    ''' <summary>The sign that makes a credit note's line amount negative (a positive one times -1).</summary>
+    Private Const Nota As String = "CASE WHEN c.flag_notacredito = 'S' AND l.importe_total > 0 THEN -1 ELSE 1 END * "
 
     Friend Const Lineas As String = "SELECT a.*, g.marca, f.categoria, h.linea, x.item AS temporada, d.sucursal, d.sucursal AS punto_emision, d.idcanal, " &
         "CAST(d.idcanal AS varchar(10)) AS canal, e.empresa FROM (SELECT c.idtransaccion, c.idempresa, c.idsucursal, c.fecha_documento, CAST(c.fecha_documento AS date) AS fecha_documento2, " &
@@ -10,8 +13,8 @@ Public Class VentasBI_BL
         "l.secuencia, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, p.codigo_padre, p.codigo_marca, p.codigo_categoria AS idcategoria, p.codigo_linea AS idlinea, " &
         "p.sublinea, p.coleccion, p.color, p.talla, p.origen, p.codigo_unimed AS unidad_medida, p.codigotemporada, p.codigo_barras, " &
         "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS factor, l.cantidad * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS cantidad, l.precio_unitario, " &
-        "l.porcentaje_descuento AS porc_descuento, l.importe_descuento, l.importe_subtotal, " &
-        "l.importe_impuesto, l.importe_total, " &
+        "l.porcentaje_descuento AS porc_descuento, " & Nota & "l.importe_descuento AS importe_descuento, " & Nota & "l.importe_subtotal AS importe_subtotal, " &
+        Nota & "l.importe_impuesto AS importe_impuesto, " & Nota & "l.importe_total AS importe_total, " &
         "l.costo_unitario, l.cantidad * l.costo_unitario * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS costo_venta FROM detalle_documento l " &
         "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
         "LEFT JOIN persona pe ON pe.idpersona = c.idpersona WHERE c.codigo_estado <> '05' AND l.codigo_producto <> '' AND c.fecha_documento >= @d AND c.fecha_documento < @h) a " &

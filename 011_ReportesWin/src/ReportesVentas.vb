@@ -59,7 +59,8 @@ End Class
 Public Class RPTCuentaCorrienteClientes
     Inherits ReporteBase
     Public Sub New()
-        Disenar("Cuenta corriente de clientes", "empresa_rs,fecha_desde,fecha_hasta", "cliente,tipo_documento,documento,fecha_documento,forma_pago,importe_total,importe_acuenta,saldo", "importe_total,importe_acuenta,saldo")
+        Disenar("Cuenta corriente de clientes", "empresa_rs,empresa_ruc,cliente,fecha_desde,fecha_hasta", "documento,fecha_documento,forma_pago,importe_contado,importe_promocion," &
+                "importe_total,fecha_cobranza,recibo_cobranza,importe_acuenta,saldo", "importe_contado,importe_promocion,importe_total,importe_acuenta", "saldo_final")
     End Sub
 End Class
 

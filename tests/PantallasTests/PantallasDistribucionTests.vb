@@ -112,6 +112,38 @@ Public Class PantallasDistribucionTests
         End Using
     End Sub
 
+    ''' <summary>Record de Cliente (119, its menu row), as it runs under its credential (Talratro): the seller's product in bottles (05, a box of 12)
+    ''' sold 30 on an invoice and 6 returned on a credit note lists 24 units, 2 boxes and 0 bottles, 120.00, all its units sold.</summary>
+    <Fact>
+    Public Sub RecordDeClienteListaLoVendidoMenosSuNotaDeCredito()
+        Const producto = "3000100001"
+        ' The seller as Vendedor (59) saves one linked to a customer, whom the screen's finder offers.
+        Dim vendedor As New ClienteVendedor_BE With {.Vendedor = "VENDEDOR CLIENTE", .Idpersona = 15, .Codigo_Estado = "01"}
+        ClienteVendedor_BL.Nuevo(vendedor, False)
+        For Each d In {New With {.Codigo = "001", .Cantidad = 30}, New With {.Codigo = "003", .Cantidad = 6}}
+            Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = d.Codigo, .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 15,
+                .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .IdVendedor = vendedor.Codigo_Vendedor, .Importe_Total = d.Cantidad * 5, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE) From {
+                New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = producto, .Cantidad = d.Cantidad, .Precio_Unitario = 5, .Importe_Total = d.Cantidad * 5}}})
+        Next
+        Dim credencial = General.CredencialSistema
+        General.CredencialSistema = General.eCredencial.Talratro
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim record As RercordClientes = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "RercordClientes"))
+                Ctl(record, "deDesde").EditValue = Today
+                Ctl(record, "deHasta").EditValue = Today
+                Ctl(record, "cboVendedor").Codigo = CStr(vendedor.Codigo_Vendedor)
+                record.actualizar()
+                Terminado(Ctl(record, "BackgroundWorker1"))
+                Dim fila = DirectCast(Ctl(record, "gcComisiones").DataSource, DataTable).Select("codigo_producto = '" & producto & "'").Single()
+                Assert.Equal({24D, 2D, 0D, 120D, 100D}, {"cantidad_total", "total_cajas", "total_botellas", "importe_total", "porc_venta"}.Select(Function(c) CDec(fila(c))))
+            End Using
+        Finally
+            General.CredencialSistema = credencial
+        End Try
+    End Sub
+
     ''' <summary>Runs the action picking 4 units of 1000100002 in the product list (ProductosInvetarios) it opens, answering Sí to its confirmations.</summary>
     Private Shared Sub Eligiendo(accion As Action)
         Using t As New Timer With {.Interval = 200}

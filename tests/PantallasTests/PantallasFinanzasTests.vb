@@ -449,6 +449,52 @@ Public Class PantallasFinanzasTests
                                        "@v", idv, "@d", Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar"))))
     End Sub
 
+    ''' <summary>Letras x Cobrar (307): a credit is locked ("Letra(s) con movimiento(s)") by a collection of one of its letters, not by one of the
+    ''' document that shares its id.</summary>
+    <Fact>
+    Public Sub CreditoSeBloqueaPorLasCobranzasDeSusLetras()
+        Dim id = CreditoDeUnaLetra(VentaAlCredito(40D, 15), "CREDITO COBRADO", 65)
+        Dim Bloqueado = Function()
+                            Using F As New Tran_Documento_Letra_X_Cobrar_Edit With {.Id_Registro = id, .Padre = New Tran_Documento_Letra_X_Cobrar}
+                                F.Show()
+                                Return F.Text.Contains("Letra(s) con movimiento(s)") AndAlso Not Ctl(F, "btnGrabar").Enabled
+                            End Using
+                        End Function
+        Ejecutar("INSERT INTO movimiento_documento (idtransaccion, movimiento, fecha, codigo_moneda, importe, importe_mn) VALUES (@id, 9999, CURRENT_DATE, '01', 1, 1)", "@id", id)
+        Try
+            Assert.False(Bloqueado())
+        Finally
+            Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion = @id AND movimiento = 9999", "@id", id)
+        End Try
+        Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
+            .idtransaccion = CInt(Ejecutar("SELECT idtransaccion FROM credito_documento WHERE idcredito = @c", "@c", id)), .fecha = Today, .codigo_moneda = "01",
+            .importe = 40D, .importe_mn = 40D, .importe_me = 10.67D, .tipo_cambio = 3.75D}})
+        Assert.True(Bloqueado())
+    End Sub
+
+    ''' <summary>Cuenta Corriente Por Cliente (108, its menu row): each collection at its value in the document's currency (one in dollars at its soles)
+    ''' and a credit note's application negative, so a document's collections add up to its total less its balance.</summary>
+    <Fact>
+    Public Sub CuentaCorrienteDaCadaCobranzaComoLaCuentaSuSaldo()
+        Dim factura = VentaAlCredito(300D, 15), otra = VentaAlCredito(60D, 15), nota = VentaAlCredito(20D, 15, "003")
+        Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
+            .idtransaccion = factura.IdTransaccion, .fecha = Today, .codigo_moneda = "02", .importe = 80D, .importe_mn = 300D, .importe_me = 80D, .tipo_cambio = 3.75D}})
+        CreditoDeUnaLetra(otra, "CUENTA CORRIENTE", 66, nota)
+        Using principal As New Principal
+            principal.Show()
+            Dim cuenta As CuentaCorrienteClientes = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "CuentaCorrienteClientes"))
+            Ctl(cuenta, "cboPersonas").Codigo = "15"
+            Ctl(cuenta, "deFechaInicio").EditValue = Today
+            Ctl(cuenta, "deFechaFin").EditValue = Today
+            Ctl(cuenta, "chkPendientes").EditValue = False
+            cuenta.actualizar()
+            Terminado(Ctl(cuenta, "BackgroundWorker1"))
+            Dim filas = DirectCast(Ctl(cuenta, "gcCuentaCorriente").DataSource, DataTable).Rows.Cast(Of DataRow)()
+            Dim Cobrado = Function(d As Documento_Transaccion_BE) filas.Where(Function(f) CInt(f("idtransaccion")) = d.IdTransaccion).Sum(Function(f) CDec(f("importe_acuenta")))
+            Assert.Equal({300D, 60D, -20D}, {Cobrado(factura), Cobrado(otra), Cobrado(nota)})
+        End Using
+    End Sub
+
     ''' <summary>An Ecuador retention counts once, in the receivables (298) and in Facturación (299), also when it is corrected in Retenciones (308).</summary>
     <Fact>
     Public Sub RetencionCorregidaCuentaUnaVez()

@@ -129,8 +129,12 @@ Public Class DocumentoVentaTests
         Assert.True(CInt(fila("trx")) >= 1)
     End Sub
 
+    ''' <summary>Análisis de Ventas (331) and Avance de Meta (71, the day's amount): a credit note takes its sale away whichever way it is stored,
+    ''' the register's (amounts negative) and Reg. Doc. Ventas' (003, amounts positive).</summary>
     <Fact>
-    Public Sub Nota_de_credito_se_resta_de_su_venta_en_el_analisis()
+    Public Sub Notas_de_credito_se_restan_de_sus_ventas_en_el_analisis_y_el_avance()
+        Dim Avance = Function() Venta_BL.avanceMes(Today.Year, Today.Month, 1, 0).Rows.Cast(Of DataRow)().Where(Function(r) CDate(r("Fecha")) = Today).Sum(Function(r) CDec(r("Importe")))
+        Dim antes = Avance()
         Dim vendida = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), Nothing, Nothing)
         ' The credit note as VentaRapidaNuevaNCLocal writes it: its amounts negative, its quantity positive.
         Dim nota = Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118))
@@ -138,10 +142,15 @@ Public Class DocumentoVentaTests
         nota.Importe_Total = -118 : nota.Importe_SubTotal = -100 : nota.Importe_Impuesto = -18
         nota.Detalles(0).Importe_Total = -118 : nota.Detalles(0).Importe_SubTotal = -100 : nota.Detalles(0).Importe_Impuesto = -18
         Dim id = DocumentoVenta_BL.NuevoComercial(nota, Nothing, Nothing)
-        Dim filas = VentasBI_BL.AnalisisVentas(Today, Today, "a.idtransaccion IN (" & vendida & ", " & id & ")", 0).Rows.Cast(Of DataRow)()
-        Assert.Equal(2, filas.Count())
+        ' An invoice of Reg. Doc. Ventas and its credit note, as its editor saves them.
+        Dim mayorista = {"001", "003"}.Select(Function(d) Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = d, .Numero_Serie = 1,
+            .Fecha_Documento = Today, .IdPersona = 15, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Importe_Total = 59, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE) From {
+            New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = Venta.Producto, .Cantidad = 1, .Precio_Unitario = 59, .Importe_SubTotal = 50, .Importe_Total = 59}}})).ToList()
+        Dim filas = VentasBI_BL.AnalisisVentas(Today, Today, "a.idtransaccion IN (" & vendida & ", " & id & ", " & String.Join(", ", mayorista) & ")", 0).Rows.Cast(Of DataRow)()
+        Assert.Equal(4, filas.Count())
         Assert.Equal(0D, filas.Sum(Function(r) CDec(r("importe_total"))))
         Assert.Equal(0D, filas.Sum(Function(r) CDec(r("cantidad"))))
+        Assert.Equal(antes, Avance())
     End Sub
 
 End Class
