@@ -407,8 +407,10 @@ Public Class Documento_Transaccion_BL
         Return EstadoCuenta("a.idpersona = @id", IdPersona, FechaIni, FechaFin, Filtro)
     End Function
 
+    ''' <summary>Cuenta Corriente Por Vendedor's list: the seller's documents of the period, one row each with its balance as the receivables give it.</summary>
     Public Shared Function estadoCuentaPorVendedor(ByVal IdVendedor As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return EstadoCuenta("a.idvendedor = @id", IdVendedor, FechaIni, FechaFin, Filtro)
+        Return Datos.Tabla(Cartera & " AND a.idvendedor = @id" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento, a.idtransaccion",
+                           "@id", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
     ''' <summary>The kind of sale that the statements print (CONTADO, CREDITO, PROMOCION): every credit term, and a letter of exchange (no payment form), is CREDITO.</summary>

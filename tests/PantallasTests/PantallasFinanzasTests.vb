@@ -495,6 +495,42 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Cuenta Corriente Por Vendedor (109, its menu row): a document collected twice is listed once, with its balance.</summary>
+    <Fact>
+    Public Sub CuentaPorVendedorListaCadaDocumentoUnaVez()
+        Dim factura = VentaAlCredito(99.9D, 15)
+        Documento_Transaccion_BL.registraMovimientos((From i In {20D, 30D} Select New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = factura.IdTransaccion,
+            .fecha = Today, .codigo_moneda = "01", .importe = i, .importe_mn = i, .importe_me = Math.Round(i / 3.75D, 2), .tipo_cambio = 3.75D}).ToList())
+        Using principal As New Principal
+            principal.Show()
+            Dim cuenta As CuentaCorrienteVendedores = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "CuentaCorrienteVendedores"))
+            Ctl(cuenta, "cboVendedores").Codigo = "1"
+            Ctl(cuenta, "deFechaInicio").EditValue = Today
+            Ctl(cuenta, "deFechaFin").EditValue = Today
+            cuenta.actualizar()
+            Terminado(Ctl(cuenta, "BackgroundWorker1"))
+            Dim filas = DirectCast(Ctl(cuenta, "gcCuentas").DataSource, DataTable).Select("idtransaccion = " & factura.IdTransaccion)
+            Assert.Equal({49.9D}, filas.Select(Function(f) CDec(f("saldo"))))
+        End Using
+    End Sub
+
+    ''' <summary>Avance de Meta (71, its menu row): the day's sales count an invoice once, not again as the letter of exchange it is taken into.</summary>
+    <Fact>
+    Public Sub AvanceDeMetaNoCuentaLaLetraDeUnaVenta()
+        Using principal As New Principal
+            principal.Show()
+            Dim avance As AvanceMeta = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "AvanceMeta"))
+            Dim Dia = Function()
+                          Terminado(Ctl(avance, "hiloDatos"))
+                          Return DirectCast(Ctl(avance, "gcPrincipal").DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) CDate(r("Fecha")) = Today).Sum(Function(r) CDec(r("Importe")))
+                      End Function
+            Dim antes = Dia()
+            CreditoDeUnaLetra(VentaAlCredito(40D, 15), "AVANCE DE META", 67)
+            avance.actualizar()
+            Assert.Equal(antes + 40D, Dia())
+        End Using
+    End Sub
+
     ''' <summary>An Ecuador retention counts once, in the receivables (298) and in Facturación (299), also when it is corrected in Retenciones (308).</summary>
     <Fact>
     Public Sub RetencionCorregidaCuentaUnaVez()
