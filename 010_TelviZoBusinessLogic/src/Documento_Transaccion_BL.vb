@@ -407,10 +407,12 @@ Public Class Documento_Transaccion_BL
         Return EstadoCuenta("a.idpersona = @id", IdPersona, FechaIni, FechaFin, Filtro)
     End Function
 
-    ''' <summary>Cuenta Corriente Por Vendedor's list: the seller's documents of the period, one row each with its balance as the receivables give it.</summary>
+    ''' <summary>Cuenta Corriente Por Vendedor's list: the seller's documents of the period (not annulled), one row each with its balance in soles
+    ''' as the receivables (Estado de Cuentas x Cobrar) give it, so their sum is what the seller's customers owe.</summary>
     Public Shared Function estadoCuentaPorVendedor(ByVal IdVendedor As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(Cartera & " AND a.idvendedor = @id" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento, a.idtransaccion",
-                           "@id", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni, "@fin", FechaFin)
+        Return Datos.Tabla("SELECT a.idtransaccion, a.documento, a.fecha_documento, a.persona, a.vendedor, a.importe_saldo_soles AS saldo FROM (" & Cartera &
+                           " AND a.idvendedor = @id AND a.codigo_estado <> '05'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) &
+                           ") a) a ORDER BY a.fecha_documento, a.idtransaccion", "@id", CInt(Val(If(IdVendedor, 0))), "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
     ''' <summary>The kind of sale that the statements print (CONTADO, CREDITO, PROMOCION): every credit term, and a letter of exchange (no payment form), is CREDITO.</summary>

@@ -11,9 +11,10 @@ Public Class PantallasFinanzasTests
     End Sub
 
     ''' <summary>A credit invoice (30 days; or the document given) of one line for the amount, as Reg. Doc. Ventas saves it.</summary>
-    Private Shared Function VentaAlCredito(importe As Decimal, Optional persona As Integer = 3, Optional documento As String = "001", Optional igv As Decimal = 0) As Documento_Transaccion_BE
+    Private Shared Function VentaAlCredito(importe As Decimal, Optional persona As Integer = 3, Optional documento As String = "001", Optional igv As Decimal = 0,
+                                           Optional moneda As String = "01") As Documento_Transaccion_BE
         Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = documento, .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
-            .IdPersona = persona, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe, .Importe_IGV = igv, .Importe_SubTotal = importe - igv,
+            .IdPersona = persona, .Codigo_Moneda = moneda, .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe, .Importe_IGV = igv, .Importe_SubTotal = importe - igv,
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
             .Precio_Unitario = importe, .Importe_Total = importe}})}
         Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
@@ -495,12 +496,15 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
-    ''' <summary>Cuenta Corriente Por Vendedor (109, its menu row): a document collected twice is listed once, with its balance.</summary>
+    ''' <summary>Cuenta Corriente Por Vendedor (109, its menu row): a document collected twice is listed once, with its balance; a dollar document's
+    ''' balance in soles, as the receivables give it.</summary>
     <Fact>
     Public Sub CuentaPorVendedorListaCadaDocumentoUnaVez()
-        Dim factura = VentaAlCredito(99.9D, 15)
+        Dim factura = VentaAlCredito(99.9D, 15), dolares = VentaAlCredito(50D, 15, moneda:="02")
         Documento_Transaccion_BL.registraMovimientos((From i In {20D, 30D} Select New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = factura.IdTransaccion,
-            .fecha = Today, .codigo_moneda = "01", .importe = i, .importe_mn = i, .importe_me = Math.Round(i / 3.75D, 2), .tipo_cambio = 3.75D}).ToList())
+            .fecha = Today, .codigo_moneda = "01", .importe = i, .importe_mn = i, .importe_me = Math.Round(i / 3.75D, 2), .tipo_cambio = 3.75D}).Append(
+            New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = dolares.IdTransaccion, .fecha = Today, .codigo_moneda = "02", .importe = 10D, .importe_mn = 37.5D,
+            .importe_me = 10D, .tipo_cambio = 3.75D}).ToList())
         Using principal As New Principal
             principal.Show()
             Dim cuenta As CuentaCorrienteVendedores = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "CuentaCorrienteVendedores"))
@@ -509,8 +513,8 @@ Public Class PantallasFinanzasTests
             Ctl(cuenta, "deFechaFin").EditValue = Today
             cuenta.actualizar()
             Terminado(Ctl(cuenta, "BackgroundWorker1"))
-            Dim filas = DirectCast(Ctl(cuenta, "gcCuentas").DataSource, DataTable).Select("idtransaccion = " & factura.IdTransaccion)
-            Assert.Equal({49.9D}, filas.Select(Function(f) CDec(f("saldo"))))
+            Dim filas = DirectCast(Ctl(cuenta, "gcCuentas").DataSource, DataTable).Select("idtransaccion IN (" & factura.IdTransaccion & ", " & dolares.IdTransaccion & ")", "idtransaccion")
+            Assert.Equal({49.9D, 150D}, filas.Select(Function(f) CDec(f("saldo"))))
         End Using
     End Sub
 
