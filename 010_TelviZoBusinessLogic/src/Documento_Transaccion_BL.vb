@@ -403,10 +403,6 @@ Public Class Documento_Transaccion_BL
         Return If(v Is Nothing, "", CStr(v))
     End Function
 
-    Public Shared Function estadoCuentaPorPersona(ByVal IdPersona As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return EstadoCuenta("a.idpersona = @id", IdPersona, FechaIni, FechaFin, Filtro)
-    End Function
-
     ''' <summary>Cuenta Corriente Por Vendedor's list: the seller's documents of the period (not annulled), one row each with its balance in soles
     ''' as the receivables (Estado de Cuentas x Cobrar) give it, so their sum is what the seller's customers owe.</summary>
     Public Shared Function estadoCuentaPorVendedor(ByVal IdVendedor As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
@@ -418,15 +414,15 @@ Public Class Documento_Transaccion_BL
     ''' <summary>The kind of sale that the statements print (CONTADO, CREDITO, PROMOCION): every credit term, and a letter of exchange (no payment form), is CREDITO.</summary>
     Private Const FormaPagoCuenta As String = "CASE WHEN a.forma_pago IS NULL OR a.forma_pago LIKE 'CREDITO%' THEN 'CREDITO' ELSE a.forma_pago END AS forma_pago"
 
-    ''' <summary>Each document of the period with each of its collections (one row per collection, or one without any), each in the document's currency
-    ''' as the receivables count it (a credit note's negative), so a document's collections add up to its total less its balance.</summary>
-    Private Shared Function EstadoCuenta(ByVal Quien As String, ByVal Id As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
+    ''' <summary>Cuenta Corriente Por Cliente's list: each document of the period with each of its collections (one row per collection, or one without any),
+    ''' each in the document's currency as the receivables count it (a credit note's negative), so a document's collections add up to its total less its balance.</summary>
+    Public Shared Function estadoCuentaPorPersona(ByVal IdPersona As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.idtransaccion, a.documento, a.fecha_documento, a.persona, a.vendedor, " & FormaPagoCuenta & ", a.importe_total, a.estado, a.saldo, mv.fecha_cobranza, " &
             "CASE WHEN dc.flag_notacredito = 'S' THEN -1 ELSE 1 END * CASE WHEN a.codigo_moneda = '02' THEN mv.importe_me ELSE mv.importe_mn END AS importe_acuenta, " &
-            "mv.documento_referencia AS recibo_cobranza FROM (" & Cartera & " AND " & Quien & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
+            "mv.documento_referencia AS recibo_cobranza FROM (" & Cartera & " AND a.idpersona = @id" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
             Datos.Filtro(Filtro) & ") a) a LEFT JOIN documento dc ON dc.codigo_documento = a.codigo_documento " &
             "LEFT JOIN movimiento_documento mv ON mv.idtransaccion = a.idtransaccion AND mv.codigo_estado <> '05' ORDER BY a.fecha_documento, a.idtransaccion, mv.movimiento",
-            "@id", CInt(Val(If(Id, 0))), "@ini", FechaIni, "@fin", FechaFin)
+            "@id", CInt(Val(If(IdPersona, 0))), "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
     ''' <summary>The seller's sales of the period per product (point of sale and wholesale; credit notes take away, their amounts stored negative
