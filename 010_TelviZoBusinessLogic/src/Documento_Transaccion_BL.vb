@@ -347,7 +347,11 @@ Public Class Documento_Transaccion_BL
             l.Ejecutar("UPDATE cabecera_documento SET codigo_estado = '05', motivo_anulacion = @m, idauditoria = @aud WHERE idtransaccion = @id",
                        "@m", CStr(If(Motivo, "")), "@aud", aud, "@id", id)
             l.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idtransaccion = @id", "@id", id)
-            If CInt(Val(If(IdKardex, 0))) > 0 Then l.Ejecutar("UPDATE kardex SET codigo_estado = '05' WHERE idkardex = @k", "@k", CInt(Val(IdKardex)))
+            If CInt(Val(If(IdKardex, 0))) > 0 Then
+                ' The goods the document moved go back to the stock (Kardex_BL.Anula's way), once: an annulled kardex moves none.
+                Kardex_BL.Saldos(l, CInt(Val(IdKardex)), -1)
+                l.Ejecutar("UPDATE kardex SET codigo_estado = '05' WHERE idkardex = @k", "@k", CInt(Val(IdKardex)))
+            End If
             l.Confirmar()
         End Using
         Return True
@@ -362,6 +366,7 @@ Public Class Documento_Transaccion_BL
             l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", id)
             l.Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion = @id", "@id", id)
             If CInt(Val(If(IdKardex, 0))) > 0 Then
+                Kardex_BL.Saldos(l, CInt(Val(IdKardex)), -1)
                 l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", CInt(Val(IdKardex)))
                 l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", CInt(Val(IdKardex)))
             End If

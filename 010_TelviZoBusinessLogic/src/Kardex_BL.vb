@@ -155,7 +155,7 @@ Public Class Kardex_BL
     Private Const PrecioPedido As String = "(SELECT MAX(p.importe_total / NULLIF(p.cantidad, 0)) FROM pedido_detalle p WHERE p.idpedido = @idpedido AND p.codigo_producto = @Codigo_Producto)"
 
     ''' <summary>Moves almacen_saldo by the lines of the stored document (not annulled): Signo 1 as it is saved, -1 before it is replaced, annulled or deleted.</summary>
-    Private Shared Sub Saldos(l As Datos.Lote, IdKardex As Integer, Signo As Integer)
+    Friend Shared Sub Saldos(l As Datos.Lote, IdKardex As Integer, Signo As Integer)
         AlmacenSaldos_Asincrono_BL.MoverDocumento(l, Signo, "SELECT k.idalmacen, d.codigo_producto, COALESCE(" & Stock & ", 0) " & Movs &
                                                   " AND k.idkardex = @k GROUP BY k.idalmacen, d.codigo_producto", "@k", IdKardex)
     End Sub

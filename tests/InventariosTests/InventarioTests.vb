@@ -55,6 +55,25 @@ Public Class InventarioTests
         Assert.Equal(10D, Saldo(a, p))
     End Sub
 
+    ''' <summary>Anular of an invoice in Reg. Doc. Ventas' list (with its kardex, as the list passes it) gives the goods of its exit back to the stock;
+    ''' deleting it then (the list's action on an annulled document) moves nothing more.</summary>
+    <Fact>
+    Public Sub Anular_una_factura_devuelve_su_mercaderia_al_stock()
+        Dim p As String = Nothing, a = Almacen(p)
+        Parte(a, True, p, 10, Now.AddMinutes(-1))
+        Dim salida As New Kardex_BE With {.IdAlmacen = a, .IdMovimiento = 2, .Codigo_Documento = "005", .Numero_Serie = 1, .Fecha = Now, .Codigo_Moneda = "01",
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = 4}})}
+        Dim factura As New Documento_Transaccion_BE With {.Codigo_Documento = "001", .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 3, .Codigo_Moneda = "01",
+            .Tipo_Cambio = 3.75D, .Codigo_ForPag = "001", .Importe_Total = 40, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({
+            New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = p, .Cantidad = 4, .Precio_Unitario = 10, .Importe_Total = 40}})}
+        Dim id = Documento_Transaccion_BL.Nuevo(factura, Nothing, salida)
+        Assert.Equal(6D, Saldo(a, p))
+        Assert.True(Documento_Transaccion_BL.Anula(id, 0, "", 0, 0, factura.IdKardex, 0, 0, "ANULACION DE LA OPERACION"))
+        Assert.Equal(10D, Saldo(a, p))
+        Assert.True(Documento_Transaccion_BL.Elimina(id, 0, factura.IdKardex))
+        Assert.Equal(10D, Saldo(a, p))
+    End Sub
+
     ''' <summary>The running balance (almacen_saldo) that the register and the quick sale read.</summary>
     Private Shared Function Saldo(IdAlmacen As Integer, Producto As String) As Decimal
         Using cn As New SqlClient.SqlConnection(General.Conexion()), cmd As New SqlClient.SqlCommand("SELECT saldo FROM almacen_saldo WHERE idalmacen = @a AND codigo_producto = @p", cn)
