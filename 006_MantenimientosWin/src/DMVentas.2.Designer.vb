@@ -1464,7 +1464,7 @@ Partial Class DMVentas
         Me.cboCliente.Size = New System.Drawing.Size(300, 23)
         Me.cboCliente.TabIndex = 335
         Me.cboCliente.Tabla = Nothing
-        Me.cboCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Vendedores
+        Me.cboCliente.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Clientes
         Me.cboCliente.VerRegistro = False
         '
         'cboCanal

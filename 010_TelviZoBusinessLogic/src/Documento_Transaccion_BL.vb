@@ -432,10 +432,10 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>The seller's sales of the period per product (point of sale and wholesale; credit notes take away, their amounts stored negative
     ''' by the register, positive by Reg. Doc. Ventas): units and amounts sold cash (contado), on credit and free (promocion), the product's
-    ''' commission per unit (producto.comision) and its units per box (producto.factor).</summary>
+    ''' commission per unit (producto.comision) and its units per box (producto.factor); the amounts in soles (a dollar document's at its rate).</summary>
     Public Shared Function ComisionesPorVendedorPorFechas(ByVal IdVendedor As Object, ByVal FechaIni As Date, ByVal FechaFin As Date) As DataTable
         Const Contado = "l.importe_total <> 0 AND COALESCE(f.nro_dias, 0) = 0", Credito = "l.importe_total <> 0 AND f.nro_dias > 0"
-        Const Importe = "CASE WHEN s.signo = -1 AND l.importe_total > 0 THEN -1 ELSE 1 END * l.importe_total"
+        Const Importe = "CASE WHEN s.signo = -1 AND l.importe_total > 0 THEN -1 ELSE 1 END * CASE WHEN c.codigo_moneda = '02' THEN c.tipo_cambio ELSE 1 END * l.importe_total"
         Return Datos.Tabla("SELECT l.codigo_producto, p.producto, p.codigo_unimed, u.unidad_medida, p.comision, p.factor, " &
             "SUM(CASE WHEN " & Contado & " THEN s.signo * l.cantidad ELSE 0 END) AS cantidad_contado, SUM(CASE WHEN " & Credito & " THEN s.signo * l.cantidad ELSE 0 END) AS cantidad_credito, " &
             "SUM(s.signo * (CASE WHEN l.importe_total = 0 THEN l.cantidad ELSE 0 END + COALESCE(l.cantidad_regalo, 0))) AS cantidad_promocion, " &

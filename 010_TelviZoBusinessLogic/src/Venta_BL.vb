@@ -74,10 +74,11 @@ Public Class Venta_BL
                            "@e", CInt(Val(If(IdEmpresa, 0))), "@s", CInt(Val(If(IdSucursal, 0))), "@a", CInt(Val(If(IdAlmacen, 0))), "@top", Math.Max(1, CInt(Val(If(Topx, 10)))))
     End Function
 
-    ''' <summary>Each day's sales of the month per branch (0: all) against the month's target: its sale documents (documento.flag_venta), a letter of exchange left out.</summary>
+    ''' <summary>Each day's sales of the month per branch (0: all) against the month's target: its sale documents (documento.flag_venta), a letter of exchange left out,
+    ''' in soles (a dollar document at its rate).</summary>
     Public Shared Function avanceMes(ByVal Anio As Object, ByVal Mes As Object, ByVal IdEmpresa As Object, ByVal IdSucursal As Object) As DataTable
         Dim d As New Date(CInt(Val(Anio)), Math.Max(1, CInt(Val(Mes))), 1)
-        Return Datos.Tabla("SELECT s.sucursal, CAST(c.fecha_documento AS date) AS ""Fecha"", SUM(CASE WHEN c.flag_notacredito = 'S' THEN -ABS(c.importe_total) ELSE c.importe_total END) AS ""Importe"", " &
+        Return Datos.Tabla("SELECT s.sucursal, CAST(c.fecha_documento AS date) AS ""Fecha"", SUM(CASE WHEN c.flag_notacredito = 'S' THEN -ABS(c.importe_total) ELSE c.importe_total END * CASE WHEN c.codigo_moneda = '02' THEN c.tipo_cambio ELSE 1 END) AS ""Importe"", " &
                            "COALESCE((SELECT SUM(m.meta) FROM ventas_meta m WHERE m.idsucursal = c.idsucursal AND m.anio = @anio AND m.mes = @mes), 0) AS meta FROM cabecera_documento c " &
                            "JOIN documento dv ON dv.codigo_documento = c.codigo_documento AND dv.flag_venta = 'S' LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal WHERE c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h AND c.idempresa = @e " &
                            "AND (@s = 0 OR c.idsucursal = @s) GROUP BY s.sucursal, c.idsucursal, CAST(c.fecha_documento AS date) ORDER BY 2", "@d", d, "@h", d.AddMonths(1), "@anio", d.Year,

@@ -3,8 +3,8 @@
 ''' cost; their amounts negative whichever way they are stored: the register's negative, Reg. Doc. Ventas' positive).</summary>
 Public Class VentasBI_BL
 
-    ''' <summary>The sign that makes a credit note's line amount negative (a positive one times -1).</summary>
-    Private Const Nota As String = "CASE WHEN c.flag_notacredito = 'S' AND l.importe_total > 0 THEN -1 ELSE 1 END * "
+    ''' <summary>The sign that makes a credit note's line amount negative (a positive one times -1), and the rate that gives a dollar document's amount in soles.</summary>
+    Private Const Nota As String = "CASE WHEN c.flag_notacredito = 'S' AND l.importe_total > 0 THEN -1 ELSE 1 END * CASE WHEN c.codigo_moneda = '02' THEN c.tipo_cambio ELSE 1 END * "
 
     Friend Const Lineas As String = "SELECT a.*, g.marca, f.categoria, h.linea, x.item AS temporada, d.sucursal, d.sucursal AS punto_emision, d.idcanal, " &
         "CAST(d.idcanal AS varchar(10)) AS canal, e.empresa FROM (SELECT c.idtransaccion, c.idempresa, c.idsucursal, c.fecha_documento, CAST(c.fecha_documento AS date) AS fecha_documento2, " &

@@ -518,9 +518,10 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
-    ''' <summary>Avance de Meta (71, its menu row): the day's sales count an invoice once, not again as the letter of exchange it is taken into.</summary>
+    ''' <summary>Avance de Meta (71, its menu row): the day's sales count an invoice once, not again as the letter of exchange it is taken into;
+    ''' a dollar invoice in soles, at its rate.</summary>
     <Fact>
-    Public Sub AvanceDeMetaNoCuentaLaLetraDeUnaVenta()
+    Public Sub AvanceDeMetaCuentaLaVentaUnaVezYEnSoles()
         Using principal As New Principal
             principal.Show()
             Dim avance As AvanceMeta = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "AvanceMeta"))
@@ -530,8 +531,26 @@ Public Class PantallasFinanzasTests
                       End Function
             Dim antes = Dia()
             CreditoDeUnaLetra(VentaAlCredito(40D, 15), "AVANCE DE META", 67)
+            VentaAlCredito(10D, 15, moneda:="02")
             avance.actualizar()
-            Assert.Equal(antes + 40D, Dia())
+            Assert.Equal(antes + 40D + 37.5D, Dia())
+        End Using
+    End Sub
+
+    ''' <summary>Análisis de Ventas (331, its menu row) with a customer found by RUC in its Cliente box lists that customer's lines, a dollar invoice's in soles.</summary>
+    <Fact>
+    Public Sub AnalisisDeVentasDeUnClienteDaSusLineasEnSoles()
+        Dim dolares = VentaAlCredito(10D, 774, moneda:="02")
+        VentaAlCredito(20D, 15)
+        Using principal As New Principal
+            principal.Show()
+            Dim analisis As DMVentas = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "DMVentas"))
+            Ctl(analisis, "cboCliente").Buscar(False, "20100070970")
+            Ctl(analisis, "btnActualizar").PerformClick()
+            Terminado(Ctl(analisis, "BackgroundWorker1"))
+            Dim lineas = DirectCast(Ctl(analisis, "PivotGridControl1").DataSource, DataTable)
+            Assert.Equal({774}, lineas.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idpersona"))).Distinct())
+            Assert.Equal(37.5D, CDec(lineas.Select("idtransaccion = " & dolares.IdTransaccion)(0)("importe_total")))
         End Using
     End Sub
 
