@@ -51,12 +51,17 @@ Public Class Documento_Caja_BL
                            "AND numero_documento = @n AND codigo_estado <> '05'", "@doc", CStr(If(Codigo_Documento, "")), "@s", serie, "@n", numero)
     End Function
 
-    ''' <summary>The document's lines, each numbered in codigo_detalle (its secuencia), the number the cash screens give the lines they add.</summary>
+    ''' <summary>The document's lines, each numbered in codigo_detalle (its secuencia), the number the cash screens give the lines they add;
+    ''' their amounts in soles, as the collection screen reads them (a dollar document's at its rate).</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal Codigo_Movimiento_Caja As Object) As DataTable
         Dim t = DocumentoVenta_BL.Listar_Todos_Detalles(Codigo_Movimiento_Caja)
+        Dim cambio = CDec(If(Datos.Escalar("SELECT tipo_cambio FROM cabecera_documento WHERE idtransaccion = @id AND codigo_moneda = '02'", "@id", CInt(Val(If(Codigo_Movimiento_Caja, 0)))), 1D))
         t.Columns.Add("codigo_detalle", GetType(Integer))
         For Each r As DataRow In t.Rows
             r("codigo_detalle") = r("secuencia")
+            For Each c In {"precio_unitario", "importe_subtotal", "importe_impuesto", "importe_total"}
+                If Not r.IsNull(c) Then r(c) = CDec(r(c)) * cambio
+            Next
         Next
         t.AcceptChanges()
         Return t

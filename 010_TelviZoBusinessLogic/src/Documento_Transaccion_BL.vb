@@ -136,8 +136,10 @@ Public Class Documento_Transaccion_BL
         Return Datos.Tabla(Movimientos & " AND a.iddistribucion = @id ORDER BY a.idtransaccion, a.movimiento", "@id", CInt(Val(If(IdDistribucion, 0))))
     End Function
 
+    ''' <summary>The collections of the period (of the seller's documents, or collected by the seller), as Comisiones sums them: a credit note's
+    ''' movement (the note taken into letters) negative.</summary>
     Public Shared Function ListaTodosMovimientosPorFechas(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal IdVendedor As Object) As DataTable
-        Return Datos.Tabla(Movimientos & " AND (@v = 0 OR a.idvendedor = @v OR h.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin) & " ORDER BY a.fecha",
+        Return Datos.Tabla(Negativa(Movimientos, "c.flag_notacredito = 'S'") & " AND (@v = 0 OR a.idvendedor = @v OR h.idvendedor = @v)" & Pedidos_BL.Periodo(FechaIni, FechaFin) & " ORDER BY a.fecha",
                            "@ini", FechaIni, "@fin", FechaFin, "@v", CInt(Val(If(IdVendedor, 0))))
     End Function
 
@@ -419,12 +421,12 @@ Public Class Documento_Transaccion_BL
     ''' <summary>The kind of sale that the statements print (CONTADO, CREDITO, PROMOCION): every credit term, and a letter of exchange (no payment form), is CREDITO.</summary>
     Private Const FormaPagoCuenta As String = "CASE WHEN a.forma_pago IS NULL OR a.forma_pago LIKE 'CREDITO%' THEN 'CREDITO' ELSE a.forma_pago END AS forma_pago"
 
-    ''' <summary>Cuenta Corriente Por Cliente's list: each document of the period with each of its collections (one row per collection, or one without any),
-    ''' each in the document's currency as the receivables count it (a credit note's negative), so a document's collections add up to its total less its balance.</summary>
+    ''' <summary>Cuenta Corriente Por Cliente's list: each document of the period (not annulled) with each of its collections (one row per collection, or one without any),
+    ''' each in soles as the receivables count it (a dollar document's at its rate, a credit note's negative), so a document's collections add up to its total less its balance.</summary>
     Public Shared Function estadoCuentaPorPersona(ByVal IdPersona As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.idtransaccion, a.documento, a.fecha_documento, a.persona, a.vendedor, " & FormaPagoCuenta & ", a.importe_total, a.estado, a.saldo, mv.fecha_cobranza, " &
-            "CASE WHEN dc.flag_notacredito = 'S' THEN -1 ELSE 1 END * CASE WHEN a.codigo_moneda = '02' THEN mv.importe_me ELSE mv.importe_mn END AS importe_acuenta, " &
-            "mv.documento_referencia AS recibo_cobranza FROM (" & Cartera & " AND a.idpersona = @id" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
+        Return Datos.Tabla("SELECT a.idtransaccion, a.documento, a.fecha_documento, a.persona, a.vendedor, " & FormaPagoCuenta & ", a.importe_total_soles AS importe_total, a.estado, a.importe_saldo_soles AS saldo, mv.fecha_cobranza, " &
+            "CASE WHEN dc.flag_notacredito = 'S' THEN -1 ELSE 1 END * CASE WHEN a.codigo_moneda = '02' THEN mv.importe_me * a.tipo_cambio ELSE mv.importe_mn END AS importe_acuenta, " &
+            "mv.documento_referencia AS recibo_cobranza FROM (" & Cartera & " AND a.idpersona = @id AND a.codigo_estado <> '05'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") &
             Datos.Filtro(Filtro) & ") a) a LEFT JOIN documento dc ON dc.codigo_documento = a.codigo_documento " &
             "LEFT JOIN movimiento_documento mv ON mv.idtransaccion = a.idtransaccion AND mv.codigo_estado <> '05' ORDER BY a.fecha_documento, a.idtransaccion, mv.movimiento",
             "@id", CInt(Val(If(IdPersona, 0))), "@ini", FechaIni, "@fin", FechaFin)

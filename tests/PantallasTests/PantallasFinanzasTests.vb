@@ -334,6 +334,18 @@ Public Class PantallasFinanzasTests
         Assert.Equal("12", Documento_Transaccion_BL.Obtener_Cabecera_Light(doc.IdTransaccion).Codigo_Estado)
     End Sub
 
+    ''' <summary>Facturación (299) offers a dollar invoice in soles at its rate, its list and its screen, the dollars beside.</summary>
+    <Fact>
+    Public Sub FacturacionDaLaFacturaEnDolaresEnSoles()
+        Dim doc = VentaAlCredito(31D, moneda:="02")
+        Using F As New Tran_Cuentas_x_Cobrar_DetalleDoc
+            F.Codigo_Movimiento_Caja = doc.IdTransaccion : F.Pendiente = PorCobrar(doc).Value
+            F.Show()
+            Assert.Equal({"S/. 116.25", "$ 31.00"}, {Ctl(F, "lbSoles").Text, Ctl(F, "lbDolares").Text})
+            Assert.Equal(116.25D, CDec(Ctl(F, "s_recibir").Text))
+        End Using
+    End Sub
+
     ''' <summary>What Facturación (299) offers to collect of the document (its menu's list, 9502); Nothing when it is not offered.</summary>
     Private Shared Function PorCobrar(doc As Documento_Transaccion_BE) As Decimal?
         Dim filas = Busqueda_Nuevo_BL.Listar("", "", 9502, False, True).Select("codigo_movimiento_caja=" & doc.IdTransaccion)
@@ -473,13 +485,15 @@ Public Class PantallasFinanzasTests
         Assert.True(Bloqueado())
     End Sub
 
-    ''' <summary>Cuenta Corriente Por Cliente (108, its menu row): each collection at its value in the document's currency (one in dollars at its soles)
-    ''' and a credit note's application negative, so a document's collections add up to its total less its balance.</summary>
+    ''' <summary>Cuenta Corriente Por Cliente (108, its menu row): each document and collection in soles (one in dollars at its soles, a dollar document
+    ''' at its rate) and a credit note's application negative, so a document's collections add up to its total less its balance; an annulled document left out.</summary>
     <Fact>
-    Public Sub CuentaCorrienteDaCadaCobranzaComoLaCuentaSuSaldo()
-        Dim factura = VentaAlCredito(300D, 15), otra = VentaAlCredito(60D, 15), nota = VentaAlCredito(20D, 15, "003")
-        Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
-            .idtransaccion = factura.IdTransaccion, .fecha = Today, .codigo_moneda = "02", .importe = 80D, .importe_mn = 300D, .importe_me = 80D, .tipo_cambio = 3.75D}})
+    Public Sub CuentaCorrienteDaCadaDocumentoYCobranzaEnSoles()
+        Dim factura = VentaAlCredito(300D, 15), otra = VentaAlCredito(60D, 15), nota = VentaAlCredito(20D, 15, "003"), dolares = VentaAlCredito(20D, 15, moneda:="02")
+        Dim anulada = VentaAlCredito(10D, 15)
+        Documento_Transaccion_BL.Anula(anulada.IdTransaccion, 0)
+        Documento_Transaccion_BL.registraMovimientos((From d In {factura, dolares} Select New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = d.IdTransaccion,
+            .fecha = Today, .codigo_moneda = "02", .importe = d.Importe_Total / 4, .importe_mn = d.Importe_Total * 3.75D / 4, .importe_me = d.Importe_Total / 4, .tipo_cambio = 3.75D}).ToList())
         CreditoDeUnaLetra(otra, "CUENTA CORRIENTE", 66, nota)
         Using principal As New Principal
             principal.Show()
@@ -492,7 +506,29 @@ Public Class PantallasFinanzasTests
             Terminado(Ctl(cuenta, "BackgroundWorker1"))
             Dim filas = DirectCast(Ctl(cuenta, "gcCuentaCorriente").DataSource, DataTable).Rows.Cast(Of DataRow)()
             Dim Cobrado = Function(d As Documento_Transaccion_BE) filas.Where(Function(f) CInt(f("idtransaccion")) = d.IdTransaccion).Sum(Function(f) CDec(f("importe_acuenta")))
-            Assert.Equal({300D, 60D, -20D}, {Cobrado(factura), Cobrado(otra), Cobrado(nota)})
+            Assert.Equal({281.25D, 60D, -20D, 18.75D}, {Cobrado(factura), Cobrado(otra), Cobrado(nota), Cobrado(dolares)})
+            Dim fila = filas.First(Function(f) CInt(f("idtransaccion")) = dolares.IdTransaccion)
+            Assert.Equal({75D, 56.25D}, {CDec(fila("importe_total")), CDec(fila("saldo"))})
+            Assert.Empty(filas.Where(Function(f) CInt(f("idtransaccion")) = anulada.IdTransaccion))
+        End Using
+    End Sub
+
+    ''' <summary>Comisiones (104): a credit that takes an invoice and its credit note into a letter adds the invoice less the note to the seller's collections.</summary>
+    <Fact>
+    Public Sub ComisionesRestaLaNotaDeCreditoDeLaCobranza()
+        Using pantalla As New Comisiones
+            pantalla.Show()
+            Ctl(pantalla, "deDesde").EditValue = Today
+            Ctl(pantalla, "deHasta").EditValue = Today
+            Ctl(pantalla, "cboVendedor").Codigo = "1"
+            Dim Cobranza = Function()
+                               pantalla.hilo_inicio()
+                               pantalla.hilo_fin()
+                               Return CDec(Ctl(pantalla, "txtTotalCobranza").EditValue)
+                           End Function
+            Dim antes = Cobranza()
+            CreditoDeUnaLetra(VentaAlCredito(60D, 15), "COMISIONES", 68, VentaAlCredito(20D, 15, "003"))
+            Assert.Equal(antes + 40D, Cobranza())
         End Using
     End Sub
 
