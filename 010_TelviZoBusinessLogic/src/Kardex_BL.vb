@@ -8,7 +8,7 @@ Public Class Kardex_BL
 
     Friend Const Cabecera As String = "SELECT a.idkardex, a.idempresa, a.idalmacen, al.almacen, a.codigo_documento, a.numero_serie, a.numero_documento, " &
         "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha, a.fecha_traslado, a.idmovimiento, " &
-        "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, COALESCE(NULLIF(a.nombre, ''), (SELECT pp.persona FROM persona pp WHERE pp.idpersona = a.idpersona)) AS persona, a.codigo_moneda, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
+        "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, COALESCE(NULLIF(a.nombre, ''), (SELECT pp.persona FROM persona pp WHERE pp.idpersona = a.idpersona)) AS persona, a.codigo_moneda, (SELECT mo.abreviado FROM moneda mo WHERE mo.codigo_moneda = a.codigo_moneda) AS mon, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
         "a.idkardex_referencia, a.idkardex_origen, a.idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, a.iddistribucion, " &
         "a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, a.flag_recepcionado, a.obs_recepcionado, " &
         "a.flag_consignacion, a.flag_impreso, a.folio, a.glosa, a.codigo_estado, e.estado, a.idvoucher, a.usuario_creador, a.idauditoria, " &

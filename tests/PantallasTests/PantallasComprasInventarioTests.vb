@@ -337,4 +337,48 @@ Public Class PantallasComprasInventarioTests
         Assert.Equal("15", Ejecutar("SELECT codigo_estado FROM requerimiento_kardex WHERE idrequerimiento = @r", "@r", req))
     End Sub
 
+    ''' <summary>Recepcion de Partes de Salida (210, its menu row) lists a transfer's parte de salida saved as Partes de Salida saves it; its
+    ''' Recepcionar opens the parte in ParteEdit, whose Recepcionar receives it with the comment, and the list no longer offers it.</summary>
+    <Fact>
+    Public Sub ParteDeTransferenciaSeRecepcionaDesdeSuLista()
+        Dim producto = "R" & Now.Ticks
+        Dim origen = CInt(Ejecutar("INSERT INTO almacen (almacen, idsucursal) VALUES ('HC RECEPCION ORIGEN', 1) RETURNING idalmacen"))
+        Dim destino = CInt(Ejecutar("INSERT INTO almacen (almacen, idsucursal) VALUES ('HC RECEPCION DESTINO', 1) RETURNING idalmacen"))
+        Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_estado) VALUES (@p, @p, '01', '01')", "@p", producto)
+        Ejecutar("INSERT INTO almacen_privilegio (idalmacen, codigo_usuario, idmovimiento, flag_r) VALUES (@a, @u, 3, 'S')", "@a", origen, "@u", ConfigurationManager.AppSettings("usuario_id"))
+        ' As ParteEdit saves a transfer (movement 3): the exit from the origin and its opposite entry (4) into the destination.
+        Dim parte = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = origen, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = destino, .Codigo_Moneda = "01",
+            .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now, .Codigo_Estado = "10", .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = producto, .Codigo_UniMed = "01", .Partida = "", .Cantidad = 7}})},
+            New Kardex_BE With {.IdAlmacen = destino, .Codigo_Documento = "007", .IdMovimiento = 4, .idalmacen_origen = origen, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now, .Codigo_Estado = "10"},
+            Nothing, Nothing, Nothing)
+        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim lista As ParteSalidaRecepcion = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "ParteSalidaRecepcion"))
+                Terminado(Ctl(lista, "BackgroundWorker1"))
+                Dim vista = Ctl(lista, "GridView1")
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = parte)
+                Assert.Equal({"HC RECEPCION ORIGEN", "TRANSFERENCIA ENTRE ALMACENES (SALIDA)", "S/", "N"},
+                             {"almacen", "movimiento_almacen", "mon", "flag_recepcionado"}.Select(Function(c) CStr(vista.GetFocusedRowCellValue(c))))
+                Assert.Equal(7D, CDec(vista.GetFocusedRowCellValue("cantidad")))
+                Ctl(lista, "btnEditar").PerformClick()
+                Dim edicion = Application.OpenForms.OfType(Of ParteEdit).Single(Function(f) f.IdRegistro = parte)
+                Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, Ctl(edicion, "btnRepcepcionar").Visibility)
+                Confirmando(Sub() Ctl(edicion, "btnRepcepcionar").PerformClick(), "RECIBIDO CONFORME")
+                edicion.Close()
+                Terminado(Ctl(lista, "BackgroundWorker1"))
+                Assert.Empty(DirectCast(Ctl(lista, "GridControl2").DataSource, DataTable).Select("idkardex = " & parte))
+            End Using
+            Assert.Equal("S RECIBIDO CONFORME", Ejecutar("SELECT flag_recepcionado || ' ' || obs_recepcionado FROM kardex WHERE idkardex = @k", "@k", parte))
+        Finally
+            Ejecutar("DELETE FROM detalle_kardex WHERE codigo_producto = @p", "@p", producto)
+            Ejecutar("DELETE FROM kardex WHERE idalmacen IN (@a, @b)", "@a", origen, "@b", destino)
+            Ejecutar("DELETE FROM almacen_saldo WHERE codigo_producto = @p", "@p", producto)
+            Ejecutar("DELETE FROM almacen_privilegio WHERE idalmacen = @a", "@a", origen)
+            Ejecutar("DELETE FROM almacen WHERE idalmacen IN (@a, @b)", "@a", origen, "@b", destino)
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = @p", "@p", producto)
+        End Try
+    End Sub
+
 End Class
