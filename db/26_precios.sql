@@ -33,4 +33,6 @@ INSERT INTO mb_demo.lista_precio (idlista, lista, abreviado, fecha_inicio, fecha
 SELECT setval(pg_get_serial_sequence('mb_demo.tipo_precio', 'idprecio'), 100), setval(pg_get_serial_sequence('mb_demo.lista_precio', 'idlista'), 100);
 INSERT INTO mb_demo.lista_precio_detalle (idlista, idprecio, codigo_producto, secuencia, precio, porc_descuento, precio_publico) VALUES
     (1, 1, '1000100001', 1, 89.90, 0, 89.90), (1, 1, '1000100002', 2, 89.90, 0, 89.90), (1, 1, '2000100001', 3, 149.00, 0, 149.00),
-    (1, 2, '1000100001', 1, 69.90, 0, 89.90), (1, 2, '1000100002', 2, 69.90, 0, 89.90), (1, 2, '2000100001', 3, 119.00, 0, 149.00);
+    (1, 1, '3000100001', 4, 2.50, 0, 2.50),
+    (1, 2, '1000100001', 1, 69.90, 0, 89.90), (1, 2, '1000100002', 2, 69.90, 0, 89.90), (1, 2, '2000100001', 3, 119.00, 0, 149.00),
+    (1, 2, '3000100001', 4, 2.50, 0, 2.50);

@@ -1,6 +1,6 @@
--- Reasons of the invoice documents FacturarGuias uses to invoice dispatch guides (the guide already moved the stock).
-INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, abreviado, flag_predeterminado, flag_contra_guia) VALUES
-    ('001', '02', 'VENTA CONTRA GUIA', 'VCG', 'S', 'S'), ('068', '02', 'VENTA CONTRA GUIA', 'VCG', 'S', 'S')
+-- Reasons of the invoice documents FacturarGuias uses to invoice dispatch guides (the guide, 005, already moved the stock).
+INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, abreviado, flag_predeterminado, flag_contra_guia, codigo_documento_almacen) VALUES
+    ('001', '02', 'VENTA CONTRA GUIA', 'VCG', 'S', 'S', '005'), ('068', '02', 'VENTA CONTRA GUIA', 'VCG', 'S', 'S', '005')
 ON CONFLICT DO NOTHING;
 -- A direct sale (Reg. Doc. Ventas): its lines are taken from stock and leave the warehouse under the VENTA movement, on a guide (005).
 INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, abreviado, flag_predeterminado, flag_contra_guia, flag_contra_stock, idmovimiento, codigo_documento_almacen) VALUES

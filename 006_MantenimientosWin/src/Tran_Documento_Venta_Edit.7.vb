@@ -258,6 +258,8 @@ Partial Public Class Tran_Documento_Venta_Edit
 
 
                         If Id > 0 Then
+                            ' The guides' lines invoiced now leave their remaining quantity, as Facturar Guías leaves them.
+                            If BE.flag_contra_guia = "S" Then Kardex_BL.facturarGuias(BE, Id)
                             If chkConsignacion.EditValue = "S" Then
 
                                 preparaConsignacion()

@@ -278,6 +278,37 @@ Public Class PantallasComercialPedidosTests
         End Using
     End Sub
 
+    ''' <summary>Reg. Doc. Ventas (its menu row's Nuevo): an invoice against a guide (VENTA CONTRA GUIA) whose line Agregar takes from the guide
+    ''' (VisorGuias) leaves the guide invoiced and not offered again.</summary>
+    <Fact>
+    Public Sub RegDocVentasContraGuiaDejaLaGuiaFacturada()
+        Dim guia = Kardex_BL.Nuevo(New TelviZo.BusinessEntities.Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 2, .Codigo_Documento = "005", .Numero_Serie = 1, .Fecha = Now,
+            .Codigo_Moneda = "01", .IdPersona = 15, .Detalles = New List(Of TelviZo.BusinessEntities.Kardex_BE.DetalleBE)({
+            New TelviZo.BusinessEntities.Kardex_BE.DetalleBE With {.Codigo_Producto = "2000100001", .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 7}})}, Nothing, Nothing, Nothing, Nothing)
+        Using principal As New Principal, t As New Timer With {.Interval = 200}
+            principal.Show()
+            Dim lista As Tran_Documento_Venta = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Documento_Venta"))
+            lista.Nuevo()
+            Dim F = Application.OpenForms.OfType(Of Tran_Documento_Venta_Edit).Last()
+            Ctl(F, "busDocumento").Codigo = "001"
+            Ctl(F, "cboMotivo").EditValue = "02"
+            Ctl(F, "busCliente").Codigo = "15"
+            ' The picker, its guides read, has the test's guide ticked and added.
+            AddHandler t.Tick, Sub()
+                                   For Each v In Application.OpenForms.OfType(Of VisorGuias).Where(Function(x) TypeOf Ctl(x, "gcGuias").DataSource Is DataTable).ToList()
+                                       DirectCast(Ctl(v, "gcGuias").DataSource, DataTable).Select("idkardex = " & guia)(0)("ok") = True
+                                       v.agregar()
+                                   Next
+                               End Sub
+            t.Start()
+            Ctl(F, "btnAgregar").PerformClick()
+            t.Stop()
+            Confirmando(Sub() F.Grabar())
+        End Using
+        Assert.Equal(0D, CDec(Ejecutar("SELECT SUM(cantidad - cantidad_facturada) FROM detalle_kardex WHERE idkardex = @k", "@k", guia)))
+        Assert.Equal(0, Kardex_BL.salidasPorFacturar(0, "a.idkardex = " & guia).Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub PedidosEditGuardaElTotalYElDescuentoDeCadaLinea()
         Using pantalla As New PedidosEdit
