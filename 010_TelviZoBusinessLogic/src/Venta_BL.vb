@@ -74,15 +74,31 @@ Public Class Venta_BL
                            "@e", CInt(Val(If(IdEmpresa, 0))), "@s", CInt(Val(If(IdSucursal, 0))), "@a", CInt(Val(If(IdAlmacen, 0))), "@top", Math.Max(1, CInt(Val(If(Topx, 10)))))
     End Function
 
-    ''' <summary>Each day's sales of the month per branch (0: all) against the month's target: its sale documents (documento.flag_venta), a letter of exchange left out,
-    ''' in soles (a dollar document at its rate).</summary>
+    ''' <summary>Each day of the month with sales or a target, per branch (0: all): its sales (Importe: sale documents, documento.flag_venta, so a letter
+    ''' of exchange is left out; a credit note less; in soles, a dollar document at its rate) against its target (meta: the quotas of the branch's stores
+    ''' by date, reposicion_local_cuota); dia is the day, dia_actual today, dia_texto the day as text; importe_X the day's sales of the products whose
+    ''' brand or line is named X and meta_X the quotas of the stores of brand X (0: the line has no target), for Avance de Meta's dials.</summary>
     Public Shared Function avanceMes(ByVal Anio As Object, ByVal Mes As Object, ByVal IdEmpresa As Object, ByVal IdSucursal As Object) As DataTable
         Dim d As New Date(CInt(Val(Anio)), Math.Max(1, CInt(Val(Mes))), 1)
-        Return Datos.Tabla("SELECT s.sucursal, CAST(c.fecha_documento AS date) AS ""Fecha"", SUM(CASE WHEN c.flag_notacredito = 'S' THEN -ABS(c.importe_total) ELSE c.importe_total END * CASE WHEN c.codigo_moneda = '02' THEN c.tipo_cambio ELSE 1 END) AS ""Importe"", " &
-                           "COALESCE((SELECT SUM(m.meta) FROM ventas_meta m WHERE m.idsucursal = c.idsucursal AND m.anio = @anio AND m.mes = @mes), 0) AS meta FROM cabecera_documento c " &
-                           "JOIN documento dv ON dv.codigo_documento = c.codigo_documento AND dv.flag_venta = 'S' LEFT JOIN m_sucursales s ON s.idsucursal = c.idsucursal WHERE c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h AND c.idempresa = @e " &
-                           "AND (@s = 0 OR c.idsucursal = @s) GROUP BY s.sucursal, c.idsucursal, CAST(c.fecha_documento AS date) ORDER BY 2", "@d", d, "@h", d.AddMonths(1), "@anio", d.Year,
-                           "@mes", d.Month, "@e", CInt(Val(If(IdEmpresa, 0))), "@s", CInt(Val(If(IdSucursal, 0))))
+        Dim p As New List(Of Object) From {"@d", d, "@h", d.AddMonths(1), "@hoy", Date.Today, "@e", CInt(Val(If(IdEmpresa, 0))), "@s", CInt(Val(If(IdSucursal, 0)))}
+        Dim lineas = ""
+        For Each n In {"MCH", "FINA", "EXIT", "MILK", "BLUES", "KORDA"}
+            lineas &= ", SUM(CASE WHEN @" & n & " IN (t.marca, t.linea) THEN t.importe_linea ELSE 0 END) AS importe_" & n & ", SUM(CASE WHEN t.marca_local = @" & n & " THEN t.meta ELSE 0 END) AS meta_" & n
+            p.AddRange({"@" & n, n})
+        Next
+        Dim ventas = " FROM cabecera_documento c JOIN documento dv ON dv.codigo_documento = c.codigo_documento AND dv.flag_venta = 'S' " &
+                     "WHERE c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h AND c.idempresa = @e AND (@s = 0 OR c.idsucursal = @s)"
+        Dim soles = " * CASE WHEN c.codigo_moneda = '02' THEN c.tipo_cambio ELSE 1 END"
+        Return Datos.Tabla("SELECT s.sucursal, t.fecha AS ""Fecha"", SUM(t.importe) AS ""Importe"", SUM(t.meta) AS meta, t.fecha AS dia, CAST(@hoy AS date) AS dia_actual, " &
+                           "to_char(t.fecha, 'DD/MM/YYYY') AS dia_texto" & lineas & " FROM (SELECT c.idsucursal, CAST(c.fecha_documento AS date) AS fecha, " &
+                           "CASE WHEN c.flag_notacredito = 'S' THEN -ABS(c.importe_total) ELSE c.importe_total END" & soles & " AS importe, 0 AS meta, NULL AS marca, NULL AS linea, " &
+                           "0 AS importe_linea, NULL AS marca_local" & ventas & " UNION ALL SELECT c.idsucursal, CAST(c.fecha_documento AS date), 0, 0, g.marca, h.linea, " &
+                           "CASE WHEN c.flag_notacredito = 'S' THEN -ABS(l.importe_total) ELSE l.importe_total END" & soles & ", NULL" & ventas.Replace(" FROM cabecera_documento c ",
+                           " FROM detalle_documento l JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto pr ON pr.codigo_producto = l.codigo_producto " &
+                           "LEFT JOIN marca g ON g.codigo_marca = pr.codigo_marca LEFT JOIN familia_linea h ON h.idcategoria = pr.codigo_categoria AND h.idlinea = pr.codigo_linea ") &
+                           " UNION ALL SELECT r.idsucursal, CAST(q.fecha AS date), 0, q.importe, NULL, NULL, 0, m.marca FROM reposicion_local_cuota q JOIN reposicion_local r ON r.idlocal = q.idlocal " &
+                           "LEFT JOIN marca m ON m.codigo_marca = r.codigo_marca WHERE q.fecha >= @d AND q.fecha < @h AND r.idempresa = @e AND (@s = 0 OR r.idsucursal = @s)) t " &
+                           "LEFT JOIN m_sucursales s ON s.idsucursal = t.idsucursal GROUP BY s.sucursal, t.idsucursal, t.fecha ORDER BY 2", p.ToArray())
     End Function
 
     Private Shared Function Valor(r As DataRow, c As String) As Object

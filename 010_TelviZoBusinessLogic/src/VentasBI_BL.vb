@@ -12,7 +12,7 @@ Public Class VentasBI_BL
         "c.flag_notacredito, c.idpersona, COALESCE(pe.persona, c.nombre) AS persona, pe.numero_identidad, pe.email1, pe.telefono, pe.direccion, pe.distrito, c.idvendedor, " &
         "l.secuencia, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, p.codigo_padre, p.codigo_marca, p.codigo_categoria AS idcategoria, p.codigo_linea AS idlinea, " &
         "p.sublinea, p.coleccion, p.color, p.talla, p.origen, p.codigo_unimed AS unidad_medida, p.codigotemporada, p.codigo_barras, " &
-        "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS factor, l.cantidad * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS cantidad, l.precio_unitario, " &
+        "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS factor, l.cantidad * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS cantidad, l.precio_unitario * CASE WHEN c.codigo_moneda = '02' THEN c.tipo_cambio ELSE 1 END AS precio_unitario, " &
         "l.porcentaje_descuento AS porc_descuento, " & Nota & "l.importe_descuento AS importe_descuento, " & Nota & "l.importe_subtotal AS importe_subtotal, " &
         Nota & "l.importe_impuesto AS importe_impuesto, " & Nota & "l.importe_total AS importe_total, " &
         "l.costo_unitario, l.cantidad * l.costo_unitario * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS costo_venta FROM detalle_documento l " &

@@ -573,6 +573,25 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Avance de Meta (71, its menu row): the global dial gives the day's target, a store's quota of the branch as Metas Comerciales (250)
+    ''' stores it, and the day's sales.</summary>
+    <Fact>
+    Public Sub AvanceDeMetaDaLaMetaYLaVentaDelDia()
+        Using principal As New Principal
+            principal.Show()
+            Dim avance As AvanceMeta = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "AvanceMeta"))
+            Terminado(Ctl(avance, "hiloDatos"))
+            Dim Hoy = Function(c As String) DirectCast(Ctl(avance, "gcPrincipal").DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) CDate(r("Fecha")) = Today).Sum(Function(r) CDec(r(c)))
+            Dim meta = Hoy("meta"), venta = Hoy("Importe")
+            ReposicionesLocalCuota_BL.Nuevo(New ReposicionesLocalCuota_BE With {.IdLocal = 2, .Fecha = Today, .Codigo_Moneda = "01", .Importe = 1234.5D})
+            VentaAlCredito(40D, 15)
+            avance.actualizar()
+            Terminado(Ctl(avance, "hiloDatos"))
+            Assert.Equal("META " & Format(meta + 1234.5D, "0,00.00"), Ctl(avance, "LabelComponent1").Text)
+            Assert.Equal("VENTA " & Format(venta + 40D, "0,00.00"), Ctl(avance, "LabelComponent2").Text)
+        End Using
+    End Sub
+
     ''' <summary>Análisis de Ventas (331, its menu row) with a customer found by RUC in its Cliente box lists that customer's lines, a dollar invoice's in soles.</summary>
     <Fact>
     Public Sub AnalisisDeVentasDeUnClienteDaSusLineasEnSoles()
