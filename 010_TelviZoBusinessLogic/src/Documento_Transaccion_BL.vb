@@ -338,13 +338,14 @@ Public Class Documento_Transaccion_BL
         Return Elimina(IdTransaccion, Nothing, Nothing)
     End Function
 
-    ''' <summary>Annuls the document (and its collections); a document with collections received cannot be annulled.</summary>
+    ''' <summary>Annuls the document (and its collections), giving back the guides it invoiced; a document with collections received, posted or not, cannot be annulled.</summary>
     Public Shared Function Anula(ByVal IdTransaccion As Object, ByVal IdAuditoria As Object, ByVal Doc As Object, ByVal IdVoucher As Object, ByVal IdAuditoria_Vou As Object,
                                  ByVal IdKardex As Object, ByVal IdAuditoria_Kardex As Object, ByVal Opcion As Object, ByVal Motivo As Object) As Boolean
         Dim id = CInt(Val(If(IdTransaccion, 0)))
-        If Cobranzas(id) > 0 AndAlso CInt(Val(If(Opcion, 0))) = 0 Then Return False
+        If Cobranzas(id) > 0 Then Return False
         Using l As New Datos.Lote()
             Dim aud = l.Auditar(CInt(Val(If(IdAuditoria, 0))), "ANULACION", CStr(If(Motivo, "")))
+            Kardex_BL.DevolverGuias(l, id)
             If CStr(l.Escalar("SELECT codigo_estado FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)) <> "05" Then Servir(l, id, -1)
             l.Ejecutar("UPDATE cabecera_documento SET codigo_estado = '05', motivo_anulacion = @m, idauditoria = @aud WHERE idtransaccion = @id",
                        "@m", CStr(If(Motivo, "")), "@aud", aud, "@id", id)
@@ -364,6 +365,7 @@ Public Class Documento_Transaccion_BL
         Dim id = CInt(Val(If(IdTransaccion, 0)))
         If Cobranzas(id) > 0 Then Return False
         Using l As New Datos.Lote()
+            Kardex_BL.DevolverGuias(l, id)
             If CStr(l.Escalar("SELECT codigo_estado FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)) <> "05" Then Servir(l, id, -1)
             l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", id)
             l.Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion = @id", "@id", id)

@@ -460,6 +460,9 @@ Public Class Kardex_BL
                 l.Ejecutar("UPDATE detalle_kardex SET " & col & " = " & col & " + @c, idkardex_referencia = COALESCE(NULLIF(@ref, 0), idkardex_referencia) " &
                            "WHERE idkardex = @k AND codigo_producto = @p", "@c", d.Cantidad, "@ref", Id(IdKardex), "@k", d.Idkardex, "@p", d.Codigo_Producto)
                 l.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", d.Idkardex)
+                ' The exit invoiced names its invoice (Guías Corporativas' Nro Doc. Referencia), which gives it back when annulled or deleted (DevolverGuias).
+                If Id(IdTransaccion) > 0 Then l.Ejecutar("UPDATE kardex SET codigo_documento_factura = c.codigo_documento, numero_documento_factura = c.documento " &
+                                                         "FROM cabecera_documento c WHERE c.idtransaccion = @t AND kardex.idkardex = @k", "@t", Id(IdTransaccion), "@k", d.Idkardex)
             Next
             l.Confirmar()
         End Using
@@ -472,6 +475,17 @@ Public Class Kardex_BL
             guias.Detalles.Add(New Kardex_BE.DetalleBE With {.Idkardex = d.idkardex, .Codigo_Producto = d.Codigo_Producto, .Cantidad = d.Cantidad})
         Next
         movimientoKardex(guias, 0, IdTransaccion)
+    End Sub
+
+    ''' <summary>The sale IdTransaccion annulled or deleted gives back to invoicing the lines of the exits that name it (movimientoKardex), by what its
+    ''' lines invoiced of each product; they name no invoice then.</summary>
+    Friend Shared Sub DevolverGuias(l As Datos.Lote, IdTransaccion As Integer)
+        Const Guias As String = "(SELECT k.idkardex FROM kardex k JOIN cabecera_documento c ON c.codigo_documento = k.codigo_documento_factura AND c.documento = k.numero_documento_factura " &
+            "WHERE c.idtransaccion = @id AND k.tipo_movimiento = 'S')"
+        l.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = cantidad_facturada - LEAST(cantidad_facturada, COALESCE((SELECT SUM(x.cantidad) FROM detalle_documento x " &
+                   "WHERE x.idtransaccion = @id AND x.codigo_producto = detalle_kardex.codigo_producto), 0)) WHERE idkardex IN " & Guias, "@id", IdTransaccion)
+        l.Ejecutar(Pedidos_BL.Estado & "(SELECT idpedido FROM detalle_kardex WHERE idkardex IN " & Guias & ")", "@id", IdTransaccion)
+        l.Ejecutar("UPDATE kardex SET codigo_documento_factura = '', numero_documento_factura = '' WHERE idkardex IN " & Guias, "@id", IdTransaccion)
     End Sub
 
     Public Shared Function Listar_Rotulo(ByVal IdKardex As Object, ByVal Filtro As Object) As DataTable

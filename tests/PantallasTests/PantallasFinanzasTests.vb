@@ -222,6 +222,52 @@ Public Class PantallasFinanzasTests
         Assert.StartsWith("IN-", CStr(Documento_Transaccion_BL.Listar_Todos_Cabecera_Credito(Today, Today, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("comprobante_cobranza")))
     End Sub
 
+    ''' <summary>Reg. Doc. Ventas (51): Anular of an invoice whose collection is posted (Contabilizar Ventas Crédito, 319) is refused, as before it is posted.</summary>
+    <Fact>
+    Public Sub AnularVentaConCobranzaContabilizadaSeNiega()
+        Dim doc = VentaAlCredito(24D)
+        Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
+            .idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_forma_pagoventa = "001", .codigo_moneda = "01", .tipo_cambio = 3.75D, .importe = 12D}})
+        Using F As New ContabilizarVentasCredito
+            F.Show()
+            F.actualizar_inicio() : F.actualizar_fin()
+            DirectCast(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion=" & doc.IdTransaccion)(0)("ok") = True
+            F.voucherInicio()
+        End Using
+        AnularEnRegDocVentas(doc.IdTransaccion)
+        Assert.NotEqual("05", CStr(Ejecutar("SELECT codigo_estado FROM cabecera_documento WHERE idtransaccion = @t", "@t", doc.IdTransaccion)))
+    End Sub
+
+    ''' <summary>Reg. Doc. Ventas (51): an invoice made from a guide (saved, then its guide invoiced, as Facturar Guías does) is the guide's Nro Doc. Referencia
+    ''' in Guías Corporativas (192); annulled, the guide is offered again to invoice.</summary>
+    <Fact>
+    Public Sub AnularFacturaDeGuiaOfreceLaGuiaOtraVez()
+        Dim guia = Kardex_BL.Nuevo(New TelviZo.BusinessEntities.Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 2, .Codigo_Documento = "005", .Numero_Serie = 1, .Fecha = Now,
+            .Codigo_Moneda = "01", .IdPersona = 3, .Detalles = New List(Of TelviZo.BusinessEntities.Kardex_BE.DetalleBE)({
+            New TelviZo.BusinessEntities.Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 1}})}, Nothing, Nothing, Nothing, Nothing)
+        Dim doc = VentaAlCredito(30D)
+        doc.Detalles(0).idkardex = guia
+        Kardex_BL.facturarGuias(doc, doc.IdTransaccion)
+        Assert.Equal(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", doc.IdTransaccion),
+                     Kardex_BL.ListaGuiasCorporativo(Today, Today, "a.idkardex = " & guia).Rows(0)("numero_documento_factura"))
+        AnularEnRegDocVentas(doc.IdTransaccion)
+        Assert.Equal(1, Kardex_BL.salidasPorFacturar(0, "a.idkardex = " & guia).Rows.Count)
+    End Sub
+
+    ''' <summary>Reg. Doc. Ventas' list (its menu row): Anular of the document's row, answered Sí.</summary>
+    Private Shared Sub AnularEnRegDocVentas(id As Integer)
+        Using principal As New Principal
+            principal.Show()
+            Dim lista As Tran_Documento_Venta = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Documento_Venta"))
+            lista.Actualizar()
+            Terminado(Ctl(lista, "BackgroundWorker1"))
+            Dim tb = DirectCast(Ctl(lista, "GridControl2").DataSource, DataTable)
+            Ctl(lista, "BandedGridView1").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idtransaccion = " & id)(0))
+            Confirmando(AddressOf lista.Anular)
+            Terminado(Ctl(lista, "BackgroundWorker1"))
+        End Using
+    End Sub
+
     ''' <summary>Contabilizar Ventas (318): an invoice collected in Facturación (299) in soles and in dollars is posted with a balanced collection voucher,
     ''' the dollar payment debited at its soles value.</summary>
     <Fact>
