@@ -171,6 +171,7 @@ Partial Class ParteEdit
         Me.btnExportar.Caption = "Exportar"
         Me.btnNuevo.Caption = "Nuevo"
         Me.btnRepcepcionar.Caption = "Recepcionar"
+        Me.btnRepcepcionar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         Me.btnImprimir.Caption = "Imprimir"
         Me.btnAgregarVarios.Caption = "Agregar Varios"
         Me.btnEliminar.Caption = "Eliminar"

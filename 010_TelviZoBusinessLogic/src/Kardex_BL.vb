@@ -9,12 +9,16 @@ Public Class Kardex_BL
     Friend Const Cabecera As String = "SELECT a.idkardex, a.idempresa, a.idalmacen, al.almacen, a.codigo_documento, a.numero_serie, a.numero_documento, " &
         "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha, a.fecha_traslado, a.idmovimiento, " &
         "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, COALESCE(NULLIF(a.nombre, ''), (SELECT pp.persona FROM persona pp WHERE pp.idpersona = a.idpersona)) AS persona, a.codigo_moneda, (SELECT mo.abreviado FROM moneda mo WHERE mo.codigo_moneda = a.codigo_moneda) AS mon, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
-        "a.idkardex_referencia, a.idkardex_origen, a.idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, a.iddistribucion, " &
+        "a.idkardex_referencia, a.idkardex_origen, COALESCE(a.idkardex_destino, 0) AS idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, a.iddistribucion, " &
         "a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, a.flag_recepcionado, a.obs_recepcionado, " &
         "a.flag_consignacion, a.flag_impreso, a.folio, a.glosa, a.codigo_estado, e.estado, a.idvoucher, a.usuario_creador, a.idauditoria, " &
-        "(SELECT SUM(x.cantidad) FROM detalle_kardex x WHERE x.idkardex = a.idkardex) AS cantidad " &
+        "(SELECT SUM(x.cantidad) FROM detalle_kardex x WHERE x.idkardex = a.idkardex) AS cantidad, (SELECT SUM(x.cantidad_facturada) FROM detalle_kardex x WHERE x.idkardex = a.idkardex) AS cantidad_facturada, " &
+        Facturado & " AS flag_facturado, " & Facturado & " AS flag_facturacion " &
         "FROM kardex a LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen_movimiento m ON m.idmovimiento = a.idmovimiento " &
         "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1"
+
+    ''' <summary>A guide is invoiced (S) when any of its lines is.</summary>
+    Private Const Facturado As String = "(SELECT CASE WHEN MAX(x.cantidad_facturada) > 0 THEN 'S' ELSE 'N' END FROM detalle_kardex x WHERE x.idkardex = a.idkardex)"
 
     Friend Const Detalle As String = "SELECT d.idkardex, d.secuencia, d.codigo_producto, p.producto, COALESCE(p.producto2, '') AS producto2, d.codigo_unimed, d.codigo_unimed AS unidad_medida, d.cantidad, " &
         "(SELECT u.codigo_tributario FROM unidad_medida u WHERE u.codigo_unimed = d.codigo_unimed) AS codigo_unimed_sunat, " &
@@ -382,7 +386,7 @@ Public Class Kardex_BL
 
     ''' <summary>Exits (guides) with quantities not yet invoiced; Filtro is given SQL over the header (alias a).</summary>
     Public Shared Function salidasPorFacturar(ByVal IdAlmacen As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla("SELECT a.* FROM (" & PorFacturar & ") a WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
+        Return Datos.Tabla("SELECT a.*, a.cantidad - a.cantidad_facturada AS cantidad_por_facturar FROM (" & PorFacturar & ") a WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY a.fecha", "@a", Id(IdAlmacen))
     End Function
 
     ''' <summary>The screens give whole days (fecha between 'yyyyMMdd' and 'yyyyMMdd'): fecha is the guide's day, so a guide of the last day is in at any hour.</summary>

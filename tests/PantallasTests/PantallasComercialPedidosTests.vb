@@ -309,6 +309,32 @@ Public Class PantallasComercialPedidosTests
         Assert.Equal(0, Kardex_BL.salidasPorFacturar(0, "a.idkardex = " & guia).Rows.Count)
     End Sub
 
+    ''' <summary>Guías Corporativas (192, its menu row): Anular of a guide whose lines were invoiced is refused and leaves it as it was.</summary>
+    <Fact>
+    Public Sub GuiasCorporativasNoAnulaUnaGuiaFacturada()
+        Dim guia = Kardex_BL.Nuevo(New TelviZo.BusinessEntities.Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 2, .Codigo_Documento = "005", .Numero_Serie = 1, .Fecha = Now,
+            .Codigo_Moneda = "01", .IdPersona = 15, .Detalles = New List(Of TelviZo.BusinessEntities.Kardex_BE.DetalleBE)({
+            New TelviZo.BusinessEntities.Kardex_BE.DetalleBE With {.Codigo_Producto = "2000100001", .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 5}})}, Nothing, Nothing, Nothing, Nothing)
+        Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = cantidad WHERE idkardex = @k", "@k", guia)   ' as an invoice against it leaves it
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim lista As GuiaRemisionCorporativo = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "GuiaRemisionCorporativo"))
+                Terminado(Ctl(lista, "BackgroundWorker1"))
+                Dim vista = Ctl(lista, "GridView1")
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = guia)
+                Dim antes = Application.OpenForms.Cast(Of Form).ToList()
+                Confirmando(Sub() Ctl(lista, "btnAnular").PerformClick())
+                Assert.Contains("No puede Anular una Guía que fue Facturada.", Application.OpenForms.Cast(Of Form).Except(antes).Select(Function(f) f.Controls.OfType(Of Label).FirstOrDefault()?.Text))
+                Terminado(Ctl(lista, "BackgroundWorker1"))
+            End Using
+            Assert.Equal("01", Ejecutar("SELECT codigo_estado FROM kardex WHERE idkardex = @k", "@k", guia))
+        Finally
+            Kardex_BL.EliminaDocumento(guia)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PedidosEditGuardaElTotalYElDescuentoDeCadaLinea()
         Using pantalla As New PedidosEdit
