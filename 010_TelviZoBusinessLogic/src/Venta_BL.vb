@@ -86,16 +86,16 @@ Public Class Venta_BL
             lineas &= ", SUM(CASE WHEN @" & n & " IN (t.marca, t.linea) THEN t.importe_linea ELSE 0 END) AS importe_" & n & ", SUM(CASE WHEN t.marca_local = @" & n & " THEN t.meta ELSE 0 END) AS meta_" & n
             p.AddRange({"@" & n, n})
         Next
-        Dim ventas = " FROM cabecera_documento c JOIN documento dv ON dv.codigo_documento = c.codigo_documento AND dv.flag_venta = 'S' " &
+        Dim ventas = " JOIN documento dv ON dv.codigo_documento = c.codigo_documento AND dv.flag_venta = 'S' " &
                      "WHERE c.codigo_estado <> '05' AND c.fecha_documento >= @d AND c.fecha_documento < @h AND c.idempresa = @e AND (@s = 0 OR c.idsucursal = @s)"
         Dim soles = " * CASE WHEN c.codigo_moneda = '02' THEN c.tipo_cambio ELSE 1 END"
         Return Datos.Tabla("SELECT s.sucursal, t.fecha AS ""Fecha"", SUM(t.importe) AS ""Importe"", SUM(t.meta) AS meta, t.fecha AS dia, CAST(@hoy AS date) AS dia_actual, " &
                            "to_char(t.fecha, 'DD/MM/YYYY') AS dia_texto" & lineas & " FROM (SELECT c.idsucursal, CAST(c.fecha_documento AS date) AS fecha, " &
                            "CASE WHEN c.flag_notacredito = 'S' THEN -ABS(c.importe_total) ELSE c.importe_total END" & soles & " AS importe, 0 AS meta, NULL AS marca, NULL AS linea, " &
-                           "0 AS importe_linea, NULL AS marca_local" & ventas & " UNION ALL SELECT c.idsucursal, CAST(c.fecha_documento AS date), 0, 0, g.marca, h.linea, " &
-                           "CASE WHEN c.flag_notacredito = 'S' THEN -ABS(l.importe_total) ELSE l.importe_total END" & soles & ", NULL" & ventas.Replace(" FROM cabecera_documento c ",
-                           " FROM detalle_documento l JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto pr ON pr.codigo_producto = l.codigo_producto " &
-                           "LEFT JOIN marca g ON g.codigo_marca = pr.codigo_marca LEFT JOIN familia_linea h ON h.idcategoria = pr.codigo_categoria AND h.idlinea = pr.codigo_linea ") &
+                           "0 AS importe_linea, NULL AS marca_local FROM cabecera_documento c" & ventas & " UNION ALL SELECT c.idsucursal, CAST(c.fecha_documento AS date), 0, 0, g.marca, h.linea, " &
+                           "CASE WHEN c.flag_notacredito = 'S' THEN -ABS(l.importe_total) ELSE l.importe_total END" & soles & ", NULL FROM detalle_documento l " &
+                           "JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto pr ON pr.codigo_producto = l.codigo_producto " &
+                           "LEFT JOIN marca g ON g.codigo_marca = pr.codigo_marca LEFT JOIN familia_linea h ON h.idcategoria = pr.codigo_categoria AND h.idlinea = pr.codigo_linea" & ventas &
                            " UNION ALL SELECT r.idsucursal, CAST(q.fecha AS date), 0, q.importe, NULL, NULL, 0, m.marca FROM reposicion_local_cuota q JOIN reposicion_local r ON r.idlocal = q.idlocal " &
                            "LEFT JOIN marca m ON m.codigo_marca = r.codigo_marca WHERE q.fecha >= @d AND q.fecha < @h AND r.idempresa = @e AND (@s = 0 OR r.idsucursal = @s)) t " &
                            "LEFT JOIN m_sucursales s ON s.idsucursal = t.idsucursal GROUP BY s.sucursal, t.idsucursal, t.fecha ORDER BY 2", p.ToArray())
