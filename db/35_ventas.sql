@@ -177,3 +177,6 @@ ALTER TABLE mb_demo.sri_autorizacion ADD COLUMN IF NOT EXISTS punto_emision int 
 
 -- The Ecuador sale's SRI authorisation, establishment and emission point (Tran_Documento_Venta_Ecuador_Edit reopens the sale by them).
 ALTER TABLE mb_demo.cabecera_documento ADD COLUMN IF NOT EXISTS autorizacion varchar(50), ADD COLUMN IF NOT EXISTS numero_establecimiento int, ADD COLUMN IF NOT EXISTS numero_punto_emision int;
+
+-- The exit (a guide, a consignment) each sale line comes from, which gives it back when the sale is annulled or deleted (Kardex_BL.DevolverGuias).
+ALTER TABLE mb_demo.detalle_documento ADD COLUMN IF NOT EXISTS idkardex int DEFAULT 0;

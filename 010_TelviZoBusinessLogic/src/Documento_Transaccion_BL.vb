@@ -239,9 +239,15 @@ Public Class Documento_Transaccion_BL
                 "modo_impresion = @modo_impresion, referencia = @Referencia, flag_igv_diferido = @Flag_IGV_Diferido, porc_percepcion = @porc_percepcion, idpromocion = @idpromocion " &
                 "WHERE idtransaccion = @IdTransaccion", Datos.DeBE(BE))
             Servir(l, BE.IdTransaccion, -1)
+            ' The lines keep the guide each comes from, which the screen edits them without.
+            Dim guias = l.Tabla("SELECT secuencia, codigo_producto, idkardex FROM detalle_documento WHERE idtransaccion = @id AND idkardex > 0", "@id", BE.IdTransaccion)
             l.Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)
             If BEMovimientos IsNot Nothing Then l.Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion = @id", "@id", BE.IdTransaccion)
             Lineas(l, BE, BEMovimientos)
+            For Each r As DataRow In guias.Rows
+                l.Ejecutar("UPDATE detalle_documento SET idkardex = @k WHERE idtransaccion = @id AND secuencia = @s AND codigo_producto = @p AND idkardex = 0",
+                           "@k", r("idkardex"), "@id", BE.IdTransaccion, "@s", r("secuencia"), "@p", r("codigo_producto"))
+            Next
             l.Confirmar()
             Return n > 0
         End Using
@@ -253,9 +259,9 @@ Public Class Documento_Transaccion_BL
             For Each d In BE.Detalles
                 s += 1
                 l.Ejecutar("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, cantidad_regalo, precio_unitario, porcentaje_descuento, " &
-                    "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto, idpedido, idtransaccion_percepcion, porc_percepcion, importe_percepcion, codigo_unimed_sunat) VALUES (@id, @s, " &
+                    "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto, idpedido, idtransaccion_percepcion, porc_percepcion, importe_percepcion, codigo_unimed_sunat, idkardex) VALUES (@id, @s, " &
                     "@Codigo_Producto, @Producto, @Cantidad, @Cantidad_Regalo, @Precio_Unitario, @Porc_Descuento, @Descuento, @Importe_SubTotal, @Importe_Impuesto, @Importe_Total, " &
-                    "COALESCE(@Flag_Inafecto, 'N'), @idpedido, @idtransaccion_percepcion, @Porc_Percepcion, @Importe_Percepcion, @Codigo_UniMed_SUNAT)", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
+                    "COALESCE(@Flag_Inafecto, 'N'), @idpedido, @idtransaccion_percepcion, @Porc_Percepcion, @Importe_Percepcion, @Codigo_UniMed_SUNAT, @idkardex)", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
             Next
             ' The order's lines invoiced are served: the document points at its order.
             Servir(l, BE.IdTransaccion, 1)

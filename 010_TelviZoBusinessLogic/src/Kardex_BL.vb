@@ -10,7 +10,8 @@ Public Class Kardex_BL
         "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha, a.fecha_traslado, a.idmovimiento, " &
         "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, COALESCE(NULLIF(a.nombre, ''), (SELECT pp.persona FROM persona pp WHERE pp.idpersona = a.idpersona)) AS persona, a.codigo_moneda, (SELECT mo.abreviado FROM moneda mo WHERE mo.codigo_moneda = a.codigo_moneda) AS mon, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
         "a.idkardex_referencia, a.idkardex_origen, COALESCE(a.idkardex_destino, 0) AS idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, a.iddistribucion, " &
-        "a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, a.flag_recepcionado, a.obs_recepcionado, " &
+        "a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, " &
+        "(SELECT dr.documento FROM documento dr WHERE dr.codigo_documento = a.codigo_documento_factura) AS documento_referencia, a.flag_recepcionado, a.obs_recepcionado, " &
         "a.flag_consignacion, a.flag_impreso, a.folio, a.glosa, a.codigo_estado, e.estado, a.idvoucher, a.usuario_creador, a.idauditoria, " &
         "(SELECT SUM(x.cantidad) FROM detalle_kardex x WHERE x.idkardex = a.idkardex) AS cantidad, (SELECT SUM(x.cantidad_facturada) FROM detalle_kardex x WHERE x.idkardex = a.idkardex) AS cantidad_facturada, " &
         Facturado & " AS flag_facturado, " & Facturado & " AS flag_facturacion " &
@@ -464,7 +465,7 @@ Public Class Kardex_BL
                 l.Ejecutar("UPDATE detalle_kardex SET " & col & " = " & col & " + @c, idkardex_referencia = COALESCE(NULLIF(@ref, 0), idkardex_referencia) " &
                            "WHERE idkardex = @k AND codigo_producto = @p", "@c", d.Cantidad, "@ref", Id(IdKardex), "@k", d.Idkardex, "@p", d.Codigo_Producto)
                 l.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", d.Idkardex)
-                ' The exit invoiced names its invoice (Guías Corporativas' Nro Doc. Referencia), which gives it back when annulled or deleted (DevolverGuias).
+                ' The exit invoiced names its latest invoice (Guías Corporativas' Nro Doc. Referencia); the sale's lines name the exit (DevolverGuias).
                 If Id(IdTransaccion) > 0 Then l.Ejecutar("UPDATE kardex SET codigo_documento_factura = c.codigo_documento, numero_documento_factura = c.documento " &
                                                          "FROM cabecera_documento c WHERE c.idtransaccion = @t AND kardex.idkardex = @k", "@t", Id(IdTransaccion), "@k", d.Idkardex)
             Next
@@ -481,15 +482,17 @@ Public Class Kardex_BL
         movimientoKardex(guias, 0, IdTransaccion)
     End Sub
 
-    ''' <summary>The sale IdTransaccion annulled or deleted gives back to invoicing the lines of the exits that name it (movimientoKardex), by what its
-    ''' lines invoiced of each product; they name no invoice then.</summary>
+    ''' <summary>The sale IdTransaccion, live, annulled or deleted gives back to invoicing what each of its lines took from the exit it names
+    ''' (detalle_documento.idkardex): its quantity from that exit's line of its product; the exit then names its latest other live invoice, or none.</summary>
     Friend Shared Sub DevolverGuias(l As Datos.Lote, IdTransaccion As Integer)
-        Const Guias As String = "(SELECT k.idkardex FROM kardex k JOIN cabecera_documento c ON c.codigo_documento = k.codigo_documento_factura AND c.documento = k.numero_documento_factura " &
-            "WHERE c.idtransaccion = @id AND k.tipo_movimiento = 'S')"
-        l.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = cantidad_facturada - LEAST(cantidad_facturada, COALESCE((SELECT SUM(x.cantidad) FROM detalle_documento x " &
-                   "WHERE x.idtransaccion = @id AND x.codigo_producto = detalle_kardex.codigo_producto), 0)) WHERE idkardex IN " & Guias, "@id", IdTransaccion)
+        Const Lineas As String = "FROM detalle_documento x JOIN cabecera_documento c ON c.idtransaccion = x.idtransaccion WHERE x.idtransaccion = @id AND c.codigo_estado <> '05' AND x.idkardex > 0"
+        Const Guias As String = "(SELECT x.idkardex " & Lineas & ")"
+        l.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = cantidad_facturada - LEAST(cantidad_facturada, x.cantidad) FROM (SELECT x.idkardex, x.codigo_producto, SUM(x.cantidad) AS cantidad " &
+                   Lineas & " GROUP BY x.idkardex, x.codigo_producto) x WHERE detalle_kardex.idkardex = x.idkardex AND detalle_kardex.codigo_producto = x.codigo_producto", "@id", IdTransaccion)
         l.Ejecutar(Pedidos_BL.Estado & "(SELECT idpedido FROM detalle_kardex WHERE idkardex IN " & Guias & ")", "@id", IdTransaccion)
-        l.Ejecutar("UPDATE kardex SET codigo_documento_factura = '', numero_documento_factura = '' WHERE idkardex IN " & Guias, "@id", IdTransaccion)
+        l.Ejecutar("UPDATE kardex SET (codigo_documento_factura, numero_documento_factura) = (SELECT COALESCE(MAX(v.codigo_documento), ''), COALESCE(MAX(v.documento), '') " &
+                   "FROM cabecera_documento v WHERE v.idtransaccion = (SELECT MAX(y.idtransaccion) FROM detalle_documento y JOIN cabecera_documento z ON z.idtransaccion = y.idtransaccion " &
+                   "WHERE y.idkardex = kardex.idkardex AND y.idtransaccion <> @id AND z.codigo_estado <> '05')) WHERE idkardex IN " & Guias, "@id", IdTransaccion)
     End Sub
 
     Public Shared Function Listar_Rotulo(ByVal IdKardex As Object, ByVal Filtro As Object) As DataTable

@@ -10,13 +10,14 @@ Public Class PantallasFinanzasTests
         Entorno.Iniciar()
     End Sub
 
-    ''' <summary>A credit invoice (30 days; or the document given) of one line for the amount, as Reg. Doc. Ventas saves it.</summary>
+    ''' <summary>A credit invoice (30 days; or the document given) of one line for the amount, as Reg. Doc. Ventas saves it; the number typed, or the next;
+    ''' its line from the guide given, as the guide picker fills it.</summary>
     Private Shared Function VentaAlCredito(importe As Decimal, Optional persona As Integer = 3, Optional documento As String = "001", Optional igv As Decimal = 0,
-                                           Optional moneda As String = "01") As Documento_Transaccion_BE
-        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = documento, .Numero_Serie = 1, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
+                                           Optional moneda As String = "01", Optional guia As Integer = 0, Optional numero As Integer = 0) As Documento_Transaccion_BE
+        Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = documento, .Numero_Serie = 1, .Numero_Documento = numero, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
             .IdPersona = persona, .Codigo_Moneda = moneda, .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe, .Importe_IGV = igv, .Importe_SubTotal = importe - igv,
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
-            .Precio_Unitario = importe, .Importe_Total = importe}})}
+            .Precio_Unitario = importe, .Importe_Total = importe, .idkardex = guia}})}
         Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
         Return doc
     End Function
@@ -242,17 +243,51 @@ Public Class PantallasFinanzasTests
     ''' in Guías Corporativas (192); annulled, the guide is offered again to invoice.</summary>
     <Fact>
     Public Sub AnularFacturaDeGuiaOfreceLaGuiaOtraVez()
-        Dim guia = Kardex_BL.Nuevo(New TelviZo.BusinessEntities.Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 2, .Codigo_Documento = "005", .Numero_Serie = 1, .Fecha = Now,
-            .Codigo_Moneda = "01", .IdPersona = 3, .Detalles = New List(Of TelviZo.BusinessEntities.Kardex_BE.DetalleBE)({
-            New TelviZo.BusinessEntities.Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 1}})}, Nothing, Nothing, Nothing, Nothing)
-        Dim doc = VentaAlCredito(30D)
-        doc.Detalles(0).idkardex = guia
-        Kardex_BL.facturarGuias(doc, doc.IdTransaccion)
+        Dim guia = GuiaDe(1)
+        Dim doc = FacturaDeGuia(guia)
         Assert.Equal(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", doc.IdTransaccion),
                      Kardex_BL.ListaGuiasCorporativo(Today, Today, "a.idkardex = " & guia).Rows(0)("numero_documento_factura"))
         AnularEnRegDocVentas(doc.IdTransaccion)
         Assert.Equal(1, Kardex_BL.salidasPorFacturar(0, "a.idkardex = " & guia).Rows.Count)
     End Sub
+
+    ''' <summary>Reg. Doc. Ventas (51): a guide invoiced in two parts, the first invoice annulled, gets back that part only; the guide names its live
+    ''' invoice, of the type Guías Corporativas (192) shows as Tipo Doc. Referencia.</summary>
+    <Fact>
+    Public Sub AnularPrimeraFacturaDeGuiaDevuelveSoloSuParte()
+        Dim guia = GuiaDe(3)
+        Dim primera = FacturaDeGuia(guia), segunda = FacturaDeGuia(guia)
+        AnularEnRegDocVentas(primera.IdTransaccion)
+        Dim fila = Kardex_BL.ListaGuiasCorporativo(Today, Today, "a.idkardex = " & guia).Rows(0)
+        Assert.Equal(1D, CDec(fila("cantidad_facturada")))
+        Assert.Equal(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", segunda.IdTransaccion), fila("numero_documento_factura"))
+        Assert.Equal("FACTURA", fila("documento_referencia"))
+    End Sub
+
+    ''' <summary>Reg. Doc. Ventas (51): an annulled invoice of a guide, deleted once its number is typed again for another invoice of the guide, gives back nothing again.</summary>
+    <Fact>
+    Public Sub EliminarFacturaAnuladaDeGuiaNoDevuelveOtraVez()
+        Dim guia = GuiaDe(2)
+        Dim anulada = FacturaDeGuia(guia)
+        AnularEnRegDocVentas(anulada.IdTransaccion)
+        FacturaDeGuia(guia, anulada.Numero_Documento)
+        AnularEnRegDocVentas(anulada.IdTransaccion) ' the list's Anular of an annulled document is its Eliminar
+        Assert.Equal(1D, CDec(Kardex_BL.ListaGuiasCorporativo(Today, Today, "a.idkardex = " & guia).Rows(0)("cantidad_facturada")))
+    End Sub
+
+    ''' <summary>A guide (Guías Corporativas, 192) of the quantity of one product to the customer.</summary>
+    Private Shared Function GuiaDe(cantidad As Decimal) As Integer
+        Return Kardex_BL.Nuevo(New TelviZo.BusinessEntities.Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 2, .Codigo_Documento = "005", .Numero_Serie = 1, .Fecha = Now,
+            .Codigo_Moneda = "01", .IdPersona = 3, .Detalles = New List(Of TelviZo.BusinessEntities.Kardex_BE.DetalleBE)({
+            New TelviZo.BusinessEntities.Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = cantidad}})}, Nothing, Nothing, Nothing, Nothing)
+    End Function
+
+    ''' <summary>An invoice of 1 of the guide's product (VENTA CONTRA GUIA): saved, then its guide invoiced, as Reg. Doc. Ventas does.</summary>
+    Private Shared Function FacturaDeGuia(guia As Integer, Optional numero As Integer = 0) As Documento_Transaccion_BE
+        Dim doc = VentaAlCredito(30D, guia:=guia, numero:=numero)
+        Kardex_BL.facturarGuias(doc, doc.IdTransaccion)
+        Return doc
+    End Function
 
     ''' <summary>Reg. Doc. Ventas' list (its menu row): Anular of the document's row, answered Sí.</summary>
     Private Shared Sub AnularEnRegDocVentas(id As Integer)
