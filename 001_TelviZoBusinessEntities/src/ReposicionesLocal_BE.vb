@@ -15,6 +15,11 @@ Public Class ReposicionesLocal_BE
     Public Property Prioridad As Integer
     Public Property Curva_Minima As Integer
     Public Property Curva_Maxima As Integer
+    ''' <summary>
+    ''' The store's brand (0: none) and its name.
+    ''' </summary>
+    Public Property Codigo_Marca As Integer
+    Public Property Marca As String
 
     ''' <summary>
     ''' Temporada que se repone al local.

@@ -32,6 +32,15 @@ Partial Public Class ReposicionesLocalEdit
             txtPrioridad.EditValue = BE.Prioridad
             txtCurvaMinima.EditValue = BE.Curva_Minima
             txtCurvaMaxima.EditValue = BE.Curva_Maxima
+            txtMarca.EditValue = BE.Marca
+
+            ' The Marca tab: the active brands, the store's own ticked.
+            TBMarcas = Marca_BL.Lista_CB(False)
+            TBMarcas.Columns.Add("ok", GetType(Boolean))
+            For Each r As DataRow In TBMarcas.Rows
+                r("ok") = CInt(r("codigo_marca")) = BE.Codigo_Marca
+            Next
+            gcMarcas.DataSource = TBMarcas
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
@@ -64,6 +73,10 @@ Partial Public Class ReposicionesLocalEdit
             BE.Curva_Minima = txtCurvaMinima.EditValue
             BE.Curva_Maxima = txtCurvaMaxima.EditValue
             BE.IdEmpresa = 1
+            ' The store has one brand (reposicion_local.codigo_marca): the first one ticked in the Marca tab, none when none is.
+            gvMarcas.UpdateCurrentRow()
+            Dim marcas = TBMarcas.Select("ok = True")
+            BE.Codigo_Marca = If(marcas.Length > 0, CInt(marcas(0)("codigo_marca")), 0)
 
             ' The caller must set flag_nuevo to choose between insert and update.
             If flag_nuevo Then

@@ -71,8 +71,8 @@ Public Class ReposicionesLocal_BL
                                  ByVal Descripcion As Object, ByVal TeclaRapida As Object, ByVal MenuContextual As Object) As Boolean
         Dim idauditoria = Datos.Auditar(0, "CREACION", Glosa(Formulario, Descripcion, TeclaRapida, MenuContextual))
         BE.IdLocal = Datos.Insertar("INSERT INTO reposicion_local (codigo, local, abreviado, idalmacen, idempresa, idsucursal, idpersona, flag_corner, prioridad, curva_minima, " &
-            "curva_maxima, idauditoria) VALUES (LPAD(CAST((SELECT COUNT(*) + 1 FROM reposicion_local) AS varchar(10)), 3, '0'), @Local, @Abreviado, @IdAlmacen, @IdEmpresa, " &
-            "@IdSucursal, @IdPersona, COALESCE(@Flag_Corner, 'N'), @Prioridad, @Curva_Minima, @Curva_Maxima, @aud)", Datos.DeBE(BE, "@aud", idauditoria))
+            "curva_maxima, codigo_marca, idauditoria) VALUES (LPAD(CAST((SELECT COUNT(*) + 1 FROM reposicion_local) AS varchar(10)), 3, '0'), @Local, @Abreviado, @IdAlmacen, @IdEmpresa, " &
+            "@IdSucursal, @IdPersona, COALESCE(@Flag_Corner, 'N'), @Prioridad, @Curva_Minima, @Curva_Maxima, NULLIF(@Codigo_Marca, 0), @aud)", Datos.DeBE(BE, "@aud", idauditoria))
         Return BE.IdLocal > 0
     End Function
 
@@ -82,7 +82,7 @@ Public Class ReposicionesLocal_BL
         aud = Datos.Auditar(aud, "MODIFICACION", Glosa(Formulario, Descripcion, TeclaRapida, MenuContextual))
         Return Datos.Ejecutar("UPDATE reposicion_local SET local = @Local, abreviado = @Abreviado, idalmacen = @IdAlmacen, idempresa = @IdEmpresa, idsucursal = @IdSucursal, " &
             "idpersona = @IdPersona, flag_corner = COALESCE(@Flag_Corner, flag_corner), prioridad = @Prioridad, curva_minima = @Curva_Minima, curva_maxima = @Curva_Maxima, " &
-            "idauditoria = @aud WHERE idlocal = @IdLocal", Datos.DeBE(BE, "@aud", aud)) > 0
+            "codigo_marca = NULLIF(@Codigo_Marca, 0), idauditoria = @aud WHERE idlocal = @IdLocal", Datos.DeBE(BE, "@aud", aud)) > 0
     End Function
 
     Public Shared Function Anular(ByVal IdLocal As Object, ByVal IdEmpresa As Object) As Boolean

@@ -11,12 +11,13 @@ Public Class PantallasFinanzasTests
     End Sub
 
     ''' <summary>A credit invoice (30 days; or the document given) of one line for the amount, as Reg. Doc. Ventas saves it; the number typed, or the next;
-    ''' its line from the guide given, as the guide picker fills it.</summary>
+    ''' its line of the product given, from the guide given, as the guide picker fills it.</summary>
     Private Shared Function VentaAlCredito(importe As Decimal, Optional persona As Integer = 3, Optional documento As String = "001", Optional igv As Decimal = 0,
-                                           Optional moneda As String = "01", Optional guia As Integer = 0, Optional numero As Integer = 0) As Documento_Transaccion_BE
+                                           Optional moneda As String = "01", Optional guia As Integer = 0, Optional numero As Integer = 0,
+                                           Optional producto As String = "1000100001") As Documento_Transaccion_BE
         Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = documento, .Numero_Serie = 1, .Numero_Documento = numero, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
             .IdPersona = persona, .Codigo_Moneda = moneda, .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe, .Importe_IGV = igv, .Importe_SubTotal = importe - igv,
-            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 1,
+            .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = producto, .Cantidad = 1,
             .Precio_Unitario = importe, .Importe_Total = importe, .idkardex = guia}})}
         Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
         Return doc
@@ -658,6 +659,8 @@ Public Class PantallasFinanzasTests
     ''' stores it, and the day's sales.</summary>
     <Fact>
     Public Sub AvanceDeMetaDaLaMetaYLaVentaDelDia()
+        ' A store has one quota a day (an earlier run's is dropped).
+        Ejecutar("DELETE FROM reposicion_local_cuota WHERE idlocal = 2 AND CAST(fecha AS date) = @f", "@f", Today)
         Using principal As New Principal
             principal.Show()
             Dim avance As AvanceMeta = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "AvanceMeta"))
@@ -671,6 +674,54 @@ Public Class PantallasFinanzasTests
             Assert.Equal("META " & Format(meta + 1234.5D, "0,00.00"), Ctl(avance, "LabelComponent1").Text)
             Assert.Equal("VENTA " & Format(venta + 40D, "0,00.00"), Ctl(avance, "LabelComponent2").Text)
         End Using
+    End Sub
+
+    ''' <summary>Avance de Meta (71): a store given the brand MCH (made as Marca, 197, does) in Local's (248) Marca tab, a quota of today for it
+    ''' and a sale today of a product of brand MCH show the MCH tab with that quota as its META and that sale as its VENTA.</summary>
+    <Fact>
+    Public Sub AvanceDeMetaDaLaLineaDeLaMarcaDeLaTienda()
+        If Marca_BL.Listar_Todos("marca = 'MCH'").Rows.Count = 0 Then Marca_BL.Nuevo(New Marca_BE With {.Marca = "MCH", .Abreviado = "MCH"})
+        Dim mch = CInt(Marca_BL.Listar_Todos("marca = 'MCH'").Rows(0)("codigo_marca")), producto = "MCH" & Now.Ticks
+        Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_marca, codigo_estado) VALUES (@p, @p, '01', @m, '01')", "@p", producto, "@m", mch)
+        Dim tienda As New ReposicionesLocal_BE With {.Local = "TIENDA " & producto, .IdAlmacen = 2, .IdEmpresa = 1, .IdSucursal = 1}
+        ReposicionesLocal_BL.Nuevo(tienda, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Using local As New ReposicionesLocalEdit With {.idlocal = tienda.IdLocal}
+            local.Show()
+            DirectCast(Ctl(local, "gcMarcas").DataSource, DataTable).Select("codigo_marca = " & mch)(0)("ok") = True
+            local.Grabar()
+        End Using
+        Using principal As New Principal
+            principal.Show()
+            Dim avance As AvanceMeta = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "AvanceMeta"))
+            Terminado(Ctl(avance, "hiloDatos"))
+            Dim Hoy = Function(c As String) DirectCast(Ctl(avance, "gcPrincipal").DataSource, DataTable).Rows.Cast(Of DataRow)().Where(Function(r) CDate(r("Fecha")) = Today).Sum(Function(r) CDec(r(c)))
+            Dim meta = Hoy("meta_MCH"), venta = Hoy("importe_MCH")
+            ReposicionesLocalCuota_BL.Nuevo(New ReposicionesLocalCuota_BE With {.IdLocal = tienda.IdLocal, .Fecha = Today, .Codigo_Moneda = "01", .Importe = 800D})
+            VentaAlCredito(60D, producto:=producto)
+            avance.actualizar()
+            Terminado(Ctl(avance, "hiloDatos"))
+            Assert.True(Ctl(avance, "TabControl1").TabPages.Contains(Ctl(avance, "TabPageMCH")))
+            Assert.Equal("META MCH " & Format(meta + 800D, "0,00.00") * 1, Ctl(avance, "LabelComponent8").Text)
+            Assert.Equal("VENTA " & Format(venta + 60D, "0,00.00"), Ctl(avance, "LabelComponent9").Text)
+        End Using
+    End Sub
+
+    ''' <summary>Metas Comerciales (250): a second quota for a store and day is refused with the screen's own message and the first is kept.</summary>
+    <Fact>
+    Public Sub MetasComercialesRechazaUnaSegundaCuotaDelDia()
+        Dim tienda As New ReposicionesLocal_BE With {.Local = "TIENDA CUOTA " & Now.Ticks, .IdAlmacen = 2, .IdEmpresa = 1, .IdSucursal = 1}
+        ReposicionesLocal_BL.Nuevo(tienda, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        ReposicionesLocalCuota_BL.Nuevo(New ReposicionesLocalCuota_BE With {.IdLocal = tienda.IdLocal, .Fecha = Today, .Codigo_Moneda = "01", .Importe = 1250D})
+        Dim antes = Errores()
+        Using cuota As New ReposicionesLocalCuotaEdit With {.flag_nuevo = True}
+            cuota.Show()
+            Ctl(cuota, "cboLocal").Codigo = CStr(tienda.IdLocal)
+            Ctl(cuota, "dtkFecha").EditValue = Today
+            Ctl(cuota, "txtImporte").EditValue = 100D
+            cuota.Grabar()
+        End Using
+        Assert.Equal("Ya existe la fecha para la cuota modificada", Errores().Except(antes).Single().Controls.OfType(Of Label)().Single().Text)
+        Assert.Equal(1250D, CDec(Ejecutar("SELECT SUM(importe) FROM reposicion_local_cuota WHERE idlocal = @l", "@l", tienda.IdLocal)))
     End Sub
 
     ''' <summary>Análisis de Ventas (331, its menu row) with a customer found by RUC in its Cliente box lists that customer's lines, a dollar invoice's in soles.</summary>
