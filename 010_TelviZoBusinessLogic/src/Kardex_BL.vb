@@ -208,15 +208,23 @@ Public Class Kardex_BL
 
     Private Shared Sub Reemplazar(l As Datos.Lote, BE As Kardex_BE)
         Dim idk = BE.IdKardex, aud = l.Auditar(BE.IdAuditoria, "MODIFICACION")
-        Dim viejo = l.Tabla("SELECT numero_documento, tipo_movimiento, COALESCE(iddistribucion, 0) AS iddistribucion FROM kardex WHERE idkardex = @k", "@k", idk)
+        Dim viejo = l.Tabla("SELECT numero_documento, tipo_movimiento, COALESCE(iddistribucion, 0) AS iddistribucion, codigo_estado FROM kardex WHERE idkardex = @k", "@k", idk)
         If viejo.Rows.Count = 0 Then Return
         Saldos(l, idk, -1)
-        l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", idk)
-        l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", idk)
         BE.IdAuditoria = aud
         If BE.Numero_Documento = 0 Then BE.Numero_Documento = Id(viejo.Rows(0)("numero_documento"))
         If Val(BE.Iddistribucion) = 0 Then BE.Iddistribucion = CStr(viejo.Rows(0)("iddistribucion"))
+        BE.Codigo_Estado = viejo.Rows(0)("codigo_estado").ToString()
         Grabar(l, BE, False)
+        ' What the screen doesn't edit stays as it was: the reception, the links of a transfer's exit and entry, the voucher flag,
+        ' and each kept line's (same sequence and product) invoiced and returned quantities and the document they name.
+        l.Ejecutar("UPDATE kardex SET flag_recepcionado = v.flag_recepcionado, obs_recepcionado = v.obs_recepcionado, idkardex_destino = v.idkardex_destino, " &
+                   "idkardex_referencia = v.idkardex_referencia, flag_voucher = v.flag_voucher FROM kardex v WHERE v.idkardex = @id AND kardex.idkardex = @n", "@id", idk, "@n", BE.IdKardex)
+        l.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = v.cantidad_facturada, cantidad_devuelta = v.cantidad_devuelta, idkardex_referencia = COALESCE(detalle_kardex.idkardex_referencia, v.idkardex_referencia) " &
+                   "FROM detalle_kardex v WHERE v.idkardex = @id AND detalle_kardex.idkardex = @n AND v.secuencia = detalle_kardex.secuencia AND v.codigo_producto = detalle_kardex.codigo_producto",
+                   "@id", idk, "@n", BE.IdKardex)
+        l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", idk)
+        l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", idk)
         l.Ejecutar("UPDATE detalle_kardex SET idkardex = @id WHERE idkardex = @n", "@id", idk, "@n", BE.IdKardex)
         l.Ejecutar("UPDATE kardex SET idkardex = @id WHERE idkardex = @n", "@id", idk, "@n", BE.IdKardex)
         BE.IdKardex = idk

@@ -276,10 +276,10 @@ Public Class PantallasFinanzasTests
         Assert.Equal(1D, CDec(Kardex_BL.ListaGuiasCorporativo(Today, Today, "a.idkardex = " & guia).Rows(0)("cantidad_facturada")))
     End Sub
 
-    ''' <summary>A guide (Guías Corporativas, 192) of the quantity of one product to the customer.</summary>
+    ''' <summary>A guide (Guías Corporativas, 192) of the quantity of one product to a customer, with what ParteEdit asks to save it again.</summary>
     Private Shared Function GuiaDe(cantidad As Decimal) As Integer
         Return Kardex_BL.Nuevo(New TelviZo.BusinessEntities.Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 2, .Codigo_Documento = "005", .Numero_Serie = 1, .Fecha = Now,
-            .Codigo_Moneda = "01", .IdPersona = 3, .Detalles = New List(Of TelviZo.BusinessEntities.Kardex_BE.DetalleBE)({
+            .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Detalles = New List(Of TelviZo.BusinessEntities.Kardex_BE.DetalleBE)({
             New TelviZo.BusinessEntities.Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = cantidad}})}, Nothing, Nothing, Nothing, Nothing)
     End Function
 
@@ -289,6 +289,30 @@ Public Class PantallasFinanzasTests
         Kardex_BL.facturarGuias(doc, doc.IdTransaccion)
         Return doc
     End Function
+
+    ''' <summary>Guías Corporativas (192, its menu row): an invoiced guide opened with Editar (ParteEdit) and saved with a new Observación stays
+    ''' invoiced (Facturado, its invoice named) and is not offered again to invoice.</summary>
+    <Fact>
+    Public Sub EditarGuiaFacturadaLaDejaFacturada()
+        Dim guia = GuiaDe(1)
+        Dim doc = FacturaDeGuia(guia)
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Using principal As New Principal
+            principal.Show()
+            Dim lista As GuiaRemisionCorporativo = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "GuiaRemisionCorporativo"))
+            Terminado(Ctl(lista, "BackgroundWorker1"))
+            Dim vista = Ctl(lista, "GridView1")
+            vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = guia)
+            Ctl(lista, "btnEditar").PerformClick()
+            Dim edicion = Application.OpenForms.OfType(Of ParteEdit).Single(Function(f) f.IdRegistro = guia)
+            Ctl(edicion, "txtObs").EditValue = "EDITADA"
+            Confirmando(AddressOf edicion.Grabar)
+        End Using
+        Dim fila = Kardex_BL.ListaGuiasCorporativo(Today, Today, "a.idkardex = " & guia).Rows(0)
+        Assert.Equal({"EDITADA", "S", CStr(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", doc.IdTransaccion))},
+                     {CStr(fila("glosa")), CStr(fila("flag_facturado")), CStr(fila("numero_documento_factura"))})
+        Assert.Equal(0, Kardex_BL.salidasPorFacturar(0, "a.idkardex = " & guia).Rows.Count)
+    End Sub
 
     ''' <summary>Reg. Doc. Ventas' list (its menu row): Anular of the document's row, answered Sí.</summary>
     Private Shared Sub AnularEnRegDocVentas(id As Integer)
