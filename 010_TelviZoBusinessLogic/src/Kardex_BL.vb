@@ -13,13 +13,13 @@ Public Class Kardex_BL
         "a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, " &
         "(SELECT dr.documento FROM documento dr WHERE dr.codigo_documento = a.codigo_documento_factura) AS documento_referencia, a.flag_recepcionado, a.obs_recepcionado, " &
         "a.flag_consignacion, a.flag_impreso, a.folio, a.glosa, a.codigo_estado, e.estado, a.idvoucher, a.usuario_creador, a.idauditoria, " &
-        "(SELECT SUM(x.cantidad) FROM detalle_kardex x WHERE x.idkardex = a.idkardex) AS cantidad, (SELECT SUM(x.cantidad_facturada) FROM detalle_kardex x WHERE x.idkardex = a.idkardex) AS cantidad_facturada, " &
-        Facturado & " AS flag_facturado, " & Facturado & " AS flag_facturacion " &
+        "dk.cantidad, dk.cantidad_facturada, dk.flag_facturado, dk.flag_facturado AS flag_facturacion " &
         "FROM kardex a LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen_movimiento m ON m.idmovimiento = a.idmovimiento " &
-        "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1"
+        "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado CROSS JOIN LATERAL (" & Totales & ") dk WHERE 1 = 1"
 
-    ''' <summary>A guide is invoiced (S) when any of its lines is.</summary>
-    Private Const Facturado As String = "(SELECT CASE WHEN MAX(x.cantidad_facturada) > 0 THEN 'S' ELSE 'N' END FROM detalle_kardex x WHERE x.idkardex = a.idkardex)"
+    ''' <summary>The document's lines read once: their quantities, invoiced quantities, and whether it is invoiced (S when any line is).</summary>
+    Private Const Totales As String = "SELECT SUM(x.cantidad) AS cantidad, SUM(x.cantidad_facturada) AS cantidad_facturada, " &
+        "CASE WHEN MAX(x.cantidad_facturada) > 0 THEN 'S' ELSE 'N' END AS flag_facturado FROM detalle_kardex x WHERE x.idkardex = a.idkardex"
 
     Friend Const Detalle As String = "SELECT d.idkardex, d.secuencia, d.codigo_producto, p.producto, COALESCE(p.producto2, '') AS producto2, d.codigo_unimed, d.codigo_unimed AS unidad_medida, d.cantidad, " &
         "(SELECT u.codigo_tributario FROM unidad_medida u WHERE u.codigo_unimed = d.codigo_unimed) AS codigo_unimed_sunat, " &
