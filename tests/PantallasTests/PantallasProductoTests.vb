@@ -52,4 +52,26 @@ Public Class PantallasProductoTests
         End Try
     End Sub
 
+    ''' <summary>A product made with its prices as Productos (432) saves it (Producto_BL.Nuevo: LISTA GENERAL's PRECIO PUBLICO and PRECIO
+    ''' DISTRIBUIDOR) is sold by the quick sale (93) at its public price, as the seeded products are (it came at 0.00).</summary>
+    <Fact>
+    Public Sub Producto_nuevo_con_precios_se_vende_a_su_precio_publico()
+        Dim cod = "PF" & (Now.Ticks Mod 100000000).ToString
+        Try
+            TelviZo.BusinessLogic.Producto_BL.Nuevo(New Producto_BE With {.Codigo_Producto = cod, .Producto = "POLO FINA", .Codigo_UniMed = "01", .Codigo_Categoria = "1",
+                .Codigo_Linea = "2", .Codigo_SubLinea = "1", .Tipo_Producto = 1, .Flag_Inafecto = "N", .flag_donacion = "N", .flag_icbper = "N", .Flag_No_Kardex = "N", .ListaPrecios = New List(Of Producto_BE.ListaPreciosBE)({
+                New Producto_BE.ListaPreciosBE With {.Idlista = 1, .Idprecio = 1, .Precio = 59.9D}, New Producto_BE.ListaPreciosBE With {.Idlista = 1, .Idprecio = 2, .Precio = 45D}})})
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+                Ctl(pantalla, "busGeneral").Codigo = cod
+                Dim linea = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & cod & "'").Single()
+                Assert.Equal(59.9D, CDec(linea("precio_unitario")))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM lista_precio_detalle WHERE codigo_producto = @c", "@c", cod)
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", cod)
+        End Try
+    End Sub
+
 End Class
