@@ -207,21 +207,25 @@ Public Class Kardex_BL
     End Function
 
     Private Shared Sub Reemplazar(l As Datos.Lote, BE As Kardex_BE)
-        Dim idk = BE.IdKardex, aud = l.Auditar(BE.IdAuditoria, "MODIFICACION")
-        Dim viejo = l.Tabla("SELECT numero_documento, tipo_movimiento, COALESCE(iddistribucion, 0) AS iddistribucion, codigo_estado FROM kardex WHERE idkardex = @k", "@k", idk)
+        Dim idk = BE.IdKardex
+        Dim viejo = l.Tabla("SELECT numero_documento, tipo_movimiento, COALESCE(iddistribucion, 0) AS iddistribucion, codigo_estado, idauditoria FROM kardex WHERE idkardex = @k", "@k", idk)
         If viejo.Rows.Count = 0 Then Return
         Saldos(l, idk, -1)
-        BE.IdAuditoria = aud
+        ' The modification goes to the document's own audit trail, the one with its creation (a transfer's entry comes from its screen without it).
+        BE.IdAuditoria = l.Auditar(Id(viejo.Rows(0)("idauditoria")), "MODIFICACION")
         If BE.Numero_Documento = 0 Then BE.Numero_Documento = Id(viejo.Rows(0)("numero_documento"))
         If Val(BE.Iddistribucion) = 0 Then BE.Iddistribucion = CStr(viejo.Rows(0)("iddistribucion"))
         BE.Codigo_Estado = viejo.Rows(0)("codigo_estado").ToString()
         Grabar(l, BE, False)
-        ' What the screen doesn't edit stays as it was: the reception, the links of a transfer's exit and entry, the voucher flag,
-        ' and each kept line's (same sequence and product) invoiced and returned quantities and the document they name.
+        ' What the screen doesn't edit stays as it was: the creator, the reception, the links of a transfer's exit and entry, the voucher flag,
+        ' and each product's invoiced and returned quantities (filling its lines in sequence, each up to its quantity) and the document they name.
         l.Ejecutar("UPDATE kardex SET flag_recepcionado = v.flag_recepcionado, obs_recepcionado = v.obs_recepcionado, idkardex_destino = v.idkardex_destino, " &
-                   "idkardex_referencia = v.idkardex_referencia, flag_voucher = v.flag_voucher FROM kardex v WHERE v.idkardex = @id AND kardex.idkardex = @n", "@id", idk, "@n", BE.IdKardex)
-        l.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = v.cantidad_facturada, cantidad_devuelta = v.cantidad_devuelta, idkardex_referencia = COALESCE(detalle_kardex.idkardex_referencia, v.idkardex_referencia) " &
-                   "FROM detalle_kardex v WHERE v.idkardex = @id AND detalle_kardex.idkardex = @n AND v.secuencia = detalle_kardex.secuencia AND v.codigo_producto = detalle_kardex.codigo_producto",
+                   "idkardex_referencia = v.idkardex_referencia, flag_voucher = v.flag_voucher, usuario_creador = v.usuario_creador FROM kardex v WHERE v.idkardex = @id AND kardex.idkardex = @n", "@id", idk, "@n", BE.IdKardex)
+        l.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = LEAST(x.cantidad, GREATEST(x.f - x.antes, 0)), " &
+                   "cantidad_devuelta = LEAST(x.cantidad, GREATEST(x.f + x.dv - x.antes, 0)) - LEAST(x.cantidad, GREATEST(x.f - x.antes, 0)), idkardex_referencia = COALESCE(detalle_kardex.idkardex_referencia, x.ref) " &
+                   "FROM (SELECT d.secuencia, d.cantidad, SUM(d.cantidad) OVER (PARTITION BY d.codigo_producto ORDER BY d.secuencia) - d.cantidad AS antes, v.f, v.dv, v.ref FROM detalle_kardex d " &
+                   "JOIN (SELECT codigo_producto, SUM(cantidad_facturada) AS f, SUM(cantidad_devuelta) AS dv, MAX(idkardex_referencia) AS ref FROM detalle_kardex WHERE idkardex = @id GROUP BY codigo_producto) v " &
+                   "ON v.codigo_producto = d.codigo_producto WHERE d.idkardex = @n) x WHERE detalle_kardex.idkardex = @n AND detalle_kardex.secuencia = x.secuencia",
                    "@id", idk, "@n", BE.IdKardex)
         l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", idk)
         l.Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", idk)

@@ -276,16 +276,16 @@ Public Class PantallasFinanzasTests
         Assert.Equal(1D, CDec(Kardex_BL.ListaGuiasCorporativo(Today, Today, "a.idkardex = " & guia).Rows(0)("cantidad_facturada")))
     End Sub
 
-    ''' <summary>A guide (Guías Corporativas, 192) of the quantity of one product to a customer, with what ParteEdit asks to save it again.</summary>
-    Private Shared Function GuiaDe(cantidad As Decimal) As Integer
+    ''' <summary>A guide (Guías Corporativas, 192) of the quantity of one product (or a line of each product given) to a customer, with what ParteEdit asks to save it again.</summary>
+    Private Shared Function GuiaDe(cantidad As Decimal, ParamArray productos() As String) As Integer
         Return Kardex_BL.Nuevo(New TelviZo.BusinessEntities.Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 2, .Codigo_Documento = "005", .Numero_Serie = 1, .Fecha = Now,
-            .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Detalles = New List(Of TelviZo.BusinessEntities.Kardex_BE.DetalleBE)({
-            New TelviZo.BusinessEntities.Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = cantidad}})}, Nothing, Nothing, Nothing, Nothing)
+            .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Detalles = If(productos.Length = 0, {"1000100001"}, productos).Select(
+            Function(p) New TelviZo.BusinessEntities.Kardex_BE.DetalleBE With {.Codigo_Producto = p, .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = cantidad}).ToList()}, Nothing, Nothing, Nothing, Nothing)
     End Function
 
     ''' <summary>An invoice of 1 of the guide's product (VENTA CONTRA GUIA): saved, then its guide invoiced, as Reg. Doc. Ventas does.</summary>
-    Private Shared Function FacturaDeGuia(guia As Integer, Optional numero As Integer = 0) As Documento_Transaccion_BE
-        Dim doc = VentaAlCredito(30D, guia:=guia, numero:=numero)
+    Private Shared Function FacturaDeGuia(guia As Integer, Optional numero As Integer = 0, Optional producto As String = "1000100001") As Documento_Transaccion_BE
+        Dim doc = VentaAlCredito(30D, guia:=guia, numero:=numero, producto:=producto)
         Kardex_BL.facturarGuias(doc, doc.IdTransaccion)
         Return doc
     End Function
@@ -312,6 +312,30 @@ Public Class PantallasFinanzasTests
         Assert.Equal({"EDITADA", "S", CStr(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", doc.IdTransaccion))},
                      {CStr(fila("glosa")), CStr(fila("flag_facturado")), CStr(fila("numero_documento_factura"))})
         Assert.Equal(0, Kardex_BL.salidasPorFacturar(0, "a.idkardex = " & guia).Rows.Count)
+    End Sub
+
+    ''' <summary>Guías Corporativas (192, its menu row): a guide of three products, the third invoiced, opened with Editar (ParteEdit), its first line
+    ''' deleted and saved, keeps the third product invoiced (now its second line) and its creator.</summary>
+    <Fact>
+    Public Sub EditarGuiaSinSuPrimeraLineaDejaFacturadaLaTercera()
+        Dim guia = GuiaDe(1, "1000100001", "3000100001", "2000100001")
+        FacturaDeGuia(guia, producto:="2000100001")
+        Ejecutar("UPDATE kardex SET usuario_creador = 'JPEREZ' WHERE idkardex = @k", "@k", guia) ' made by another user
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Using principal As New Principal
+            principal.Show()
+            Dim lista As GuiaRemisionCorporativo = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "GuiaRemisionCorporativo"))
+            Terminado(Ctl(lista, "BackgroundWorker1"))
+            Dim vista = Ctl(lista, "GridView1")
+            vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = guia)
+            Ctl(lista, "btnEditar").PerformClick()
+            Dim edicion = Application.OpenForms.OfType(Of ParteEdit).Single(Function(f) f.IdRegistro = guia)
+            Ctl(edicion, "GridView1").FocusedRowHandle = 0
+            Confirmando(AddressOf edicion.Eliminar)
+            Confirmando(AddressOf edicion.Grabar)
+        End Using
+        Assert.Equal({"2000100001 2 1", "JPEREZ"}, {CStr(Ejecutar("SELECT codigo_producto || ' ' || secuencia || ' ' || CAST(cantidad_facturada AS int) FROM detalle_kardex " &
+            "WHERE idkardex = @k AND cantidad_facturada > 0", "@k", guia)), CStr(Ejecutar("SELECT usuario_creador FROM kardex WHERE idkardex = @k", "@k", guia))})
     End Sub
 
     ''' <summary>Reg. Doc. Ventas' list (its menu row): Anular of the document's row, answered Sí.</summary>
