@@ -7,6 +7,7 @@ Public Class ReposicionesLocal_BE
     Public Property Almacen As String
     Public Property IdEmpresa As Integer
     Public Property IdLocal As Integer
+    Public Property Codigo As String
     Public Property Abreviado As String
     Public Property Local As String
     Public Property Flag_Corner As String

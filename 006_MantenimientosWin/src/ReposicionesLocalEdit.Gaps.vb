@@ -20,6 +20,7 @@ Partial Public Class ReposicionesLocalEdit
             ' place.
             BE = ReposicionesLocal_BL.Obtener(idlocal)
 
+            txtCodigo.EditValue = BE.Codigo
             txtLocal.EditValue = BE.Local
             txtAbreviado.EditValue = BE.Abreviado
             ' This holds "S" or "N", the designer's ValueChecked and ValueUnchecked.
@@ -91,6 +92,8 @@ Partial Public Class ReposicionesLocalEdit
             Else
                 If ReposicionesLocal_BL.Actualiza(BE, _Idsesion, _CodigoUsuario, _Nombre_Maquina, _Formulario, _Descripcion, _Tecla_Rapida, _Menu_Contextual) Then
                     AlertControl1.Show(Me, "Actualizacion de Registro", "Se actualizo el local: " & txtLocal.EditValue, "Ok", My.Resources.ok)
+                    ' Tag "1" tells ReposicionesLocal.Editar to reload its list.
+                    Me.Tag = "1"
                     Salir()
                 Else
                     AlertControl1.Show(Me, "Error", "No se actualizo el registro", "error", My.Resources.problema)

@@ -772,6 +772,38 @@ Public Class PantallasFinanzasTests
         Assert.Equal(1250D, CDec(Ejecutar("SELECT SUM(importe) FROM reposicion_local_cuota WHERE idlocal = @l", "@l", tienda.IdLocal)))
     End Sub
 
+    ''' <summary>Local (248): Editar of a store dispatched on Tuesdays lists only that store in Rutas and reads its days from it; a name changed
+    ''' and saved (Grabar) shows in the list.</summary>
+    <Fact>
+    Public Sub LocalEditaLasRutasDeSuTienda()
+        Dim tienda As New ReposicionesLocal_BE With {.Local = "TIENDA RUTAS " & Now.Ticks, .IdAlmacen = 2, .IdEmpresa = 1, .IdSucursal = 1}
+        ReposicionesLocal_BL.Nuevo(tienda, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Ejecutar("UPDATE reposicion_local SET flag_martes = 'S' WHERE idlocal = @l", "@l", tienda.IdLocal)
+        Dim rutas As DataTable = Nothing, despacho As Object = Nothing
+        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
+        Using principal As New Principal, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of ReposicionesLocalEdit).Where(Function(x) x.Visible).ToList()
+                                       rutas = Ctl(f, "GridControl1").DataSource
+                                       despacho = Ctl(f, "txtRolDespacho").EditValue
+                                       Ctl(f, "txtLocal").EditValue = tienda.Local & " B"
+                                       f.Grabar()
+                                       f.Close()
+                                   Next
+                               End Sub
+            principal.Show()
+            Dim lista As ReposicionesLocal = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "ReposicionesLocal"))
+            Dim vista = Ctl(lista, "GridView2")
+            vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idlocal")) = tienda.IdLocal)
+            t.Start()
+            lista.Editar()
+            t.Stop()
+            Assert.Equal({tienda.IdLocal}, rutas.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IDLOCAL"))))
+            Assert.Equal("M", despacho)
+            Assert.Equal(tienda.Local & " B", DirectCast(Ctl(lista, "GridControl1").DataSource, DataTable).Select("idlocal = " & tienda.IdLocal)(0)("local"))
+        End Using
+    End Sub
+
     ''' <summary>Análisis de Ventas (331, its menu row) with a customer found by RUC in its Cliente box lists that customer's lines, a dollar invoice's in soles.</summary>
     <Fact>
     Public Sub AnalisisDeVentasDeUnClienteDaSusLineasEnSoles()
