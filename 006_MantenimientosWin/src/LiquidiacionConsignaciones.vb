@@ -375,6 +375,7 @@ Public Class LiquidiacionConsignaciones
             tran_row("codigo_concepto") = 0
             tran_row("glosa") = ""
             tran_row("codigo_unimed") = rowcab("codigo_unimed")
+            tran_row("codigo_unimed_sunat") = rowcab("codigo_unimed_sunat")
             ' A zero Por Facturar on any checked row aborts before the document form opens.
             If rowcab("por_facturar") = 0 Then
                 AlertControl1.Show(Me, "Denegado", "Debe ingresar la cantidad Por Facturar para el código " & rowcab("codigo_producto"), "", My.Resources.problema)

@@ -184,7 +184,6 @@ Partial Public Class Tran_Documento_Venta_Edit
                 ' New documents start in currency "01" and take today's sale rate for currency
                 ' "02" as the exchange rate.
                 txtTipoCambio.EditValue = Tipo_Cambio_BL.Obtener_TC_Venta("02", Now())
-                cbSerie.EditValue = TB_Serie
                 chIncluyeIGV.EditValue = "N"
 
                 TB = TelviZo.BusinessLogic.Documento_Transaccion_BL.Listar_Todos_Detalles(0)

@@ -247,6 +247,8 @@ Partial Public Class Tran_Documento_Venta_Edit
                             BEKardex.Detalles = BE_Kardex.Detalles
 
                             IdDoc = Kardex_BL.Nuevo(BEKardex, Nothing, Nothing, Nothing, Nothing)
+                            ' The sale's exit names that return, which annulling the sale annuls with it.
+                            BE_Kardex.Idkardex_consignacion = IdDoc
                         End If
 
                         BE.TipoVenta = "C"
@@ -258,8 +260,8 @@ Partial Public Class Tran_Documento_Venta_Edit
 
 
                         If Id > 0 Then
-                            ' The guides' lines invoiced now leave their remaining quantity, as Facturar Guías leaves them.
-                            If BE.flag_contra_guia = "S" Then Kardex_BL.facturarGuias(BE, Id)
+                            ' The guides' lines invoiced now leave their remaining quantity, as Facturar Guías leaves them; a consignment's lines are settled below, once.
+                            If BE.flag_contra_guia = "S" And chkConsignacion.EditValue <> "S" Then Kardex_BL.facturarGuias(BE, Id)
                             If chkConsignacion.EditValue = "S" Then
 
                                 preparaConsignacion()

@@ -357,9 +357,13 @@ Public Class Documento_Transaccion_BL
                        "@m", CStr(If(Motivo, "")), "@aud", aud, "@id", id)
             l.Ejecutar("UPDATE movimiento_documento SET codigo_estado = '05' WHERE idtransaccion = @id", "@id", id)
             If CInt(Val(If(IdKardex, 0))) > 0 Then
-                ' The goods the document moved go back to the stock (Kardex_BL.Anula's way), once: an annulled kardex moves none.
-                Kardex_BL.Saldos(l, CInt(Val(IdKardex)), -1)
-                l.Ejecutar("UPDATE kardex SET codigo_estado = '05' WHERE idkardex = @k", "@k", CInt(Val(IdKardex)))
+                ' The goods the document moved go back to the stock (Kardex_BL.Anula's way), once: an annulled kardex moves none; a consignment's
+                ' sale annuls with its exit the return it made of the consigned goods (idkardex_consignacion), which stay consigned.
+                For Each k As DataRow In l.Tabla("SELECT idkardex FROM kardex WHERE idkardex = @k UNION SELECT idkardex_consignacion FROM kardex WHERE idkardex = @k AND idkardex_consignacion > 0",
+                                                 "@k", CInt(Val(IdKardex))).Rows
+                    Kardex_BL.Saldos(l, CInt(k(0)), -1)
+                    l.Ejecutar("UPDATE kardex SET codigo_estado = '05' WHERE idkardex = @k", "@k", CInt(k(0)))
+                Next
             End If
             l.Confirmar()
         End Using

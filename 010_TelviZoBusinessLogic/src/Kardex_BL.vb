@@ -460,8 +460,8 @@ Public Class Kardex_BL
     Public Shared Function traerDetallePorCliente(ByVal IdPersona As Object, ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT d.idkardex, d.secuencia, f.idalmacen, f.fecha AS fecha_emision, CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS documento, " &
             "CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS guia_remision, f.nombre AS persona, f.codigo_moneda, d.codigo_producto, p.producto, " &
-            "d.codigo_unimed, d.cantidad - d.cantidad_facturada - d.cantidad_devuelta AS cantidad, d.cantidad_devuelta, d.cantidad_facturada, d.precio_unitario, d.costo_movimiento / NULLIF(d.cantidad, 0) AS costo_unit_soles, " &
-            "d.costo_movimientod / NULLIF(d.cantidad, 0) AS costo_unit_dolares, 0 AS porc_descuento, d.importe_total FROM kardex f JOIN detalle_kardex d ON d.idkardex = f.idkardex " &
+            "d.codigo_unimed, (SELECT u.codigo_tributario FROM unidad_medida u WHERE u.codigo_unimed = d.codigo_unimed) AS codigo_unimed_sunat, d.cantidad - d.cantidad_facturada - d.cantidad_devuelta AS cantidad, d.cantidad_devuelta, d.cantidad_facturada, d.precio_unitario, d.costo_movimiento / NULLIF(d.cantidad, 0) AS costo_unit_soles, " &
+            "d.costo_movimientod / NULLIF(d.cantidad, 0) AS costo_unit_dolares, 0 AS porc_descuento, d.importe_subtotal, d.importe_impuesto, d.importe_total, p.flag_inafecto FROM kardex f JOIN detalle_kardex d ON d.idkardex = f.idkardex " &
             "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE f.idpersona = @p AND f.flag_consignacion = 'S' AND f.tipo_movimiento = 'S' AND f.codigo_estado <> '05'" &
             Datos.Filtro(Filtro) & " ORDER BY f.fecha, d.idkardex, d.secuencia", "@p", Id(IdPersona))
     End Function

@@ -1,5 +1,7 @@
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
+Imports TelviZo.BusinessEntities
+Imports TelviZo.BusinessLogic
 
 ''' <summary>Comercial > Partes de Salida (consignaciones): a new consignment (ConsignacionEdit) takes a priced line from
 ''' the line dialog (Tran_Documento_Venta_No_Registrado) and Grabar writes it with its amounts.</summary>
@@ -48,6 +50,40 @@ Public Class PantallasConsignacionTests
             Ejecutar("UPDATE almacen_saldo SET saldo = @s WHERE idalmacen = 1 AND codigo_producto = '1000100001'", "@s", antes)
             Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE glosa = @g)", "@g", glosa)
             Ejecutar("DELETE FROM kardex WHERE glosa = @g", "@g", glosa)
+        End Try
+    End Sub
+
+    ''' <summary>Liquidación de Consignaciones (25, its menu row): a consignment line ticked with 2 of its 3 Por Facturar, Genera Factura opens
+    ''' Reg. Doc. Ventas with them as a consignment sale, whose Grabar invoices them and settles them (1 still offered) without taking the goods
+    ''' out again; the invoice annulled in Reg. Doc. Ventas (51), the 3 are offered again and the stock is as it was.</summary>
+    <Fact>
+    Public Sub Liquidacion_factura_la_consignacion_y_la_salda()
+        Dim consignacion = Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
+            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100001",
+            .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 3, .Precio_Unitario = 15, .Importe_subtotal = 38.14D, .Importe_impuesto = 6.86D, .Importe_total = 45}}})
+        Dim stock = Kardex_BL.buscarStock("6000100001", 1)
+        Dim pendiente = Function() CDec(Kardex_BL.traerDetallePorCliente(15, "f.idkardex = " & consignacion).Rows(0)("cantidad"))
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim liquidacion As LiquidiacionConsignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "LiquidiacionConsignaciones"))
+                Ctl(liquidacion, "deFechaFin").EditValue = Today.AddDays(1)   ' Al: tomorrow, as the issue's user gave it
+                Ctl(liquidacion, "cboClientes").Codigo = "15"
+                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
+                Dim vista = Ctl(liquidacion, "gvLiquidacion"), celdas = CType(Ctl(liquidacion, "gcLiquidacion"), Control).Controls.OfType(Of DataGridView)().Single()
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
+                Marcar(celdas.Rows(vista.FocusedRowHandle).Cells(vista.VisibleColumns.IndexOf(vista.Columns("ok"))))
+                vista.SetFocusedRowCellValue("por_facturar", 2D)
+                Ctl(liquidacion, "btnFactura").PerformClick()
+                Confirmando(AddressOf Application.OpenForms.OfType(Of Tran_Documento_Venta_Edit).Last().Grabar)
+            End Using
+            Dim factura = Ejecutar("SELECT MAX(idtransaccion) FROM detalle_documento WHERE idkardex = @k AND cantidad = 2", "@k", consignacion)
+            Assert.Equal("S 30.00", CStr(Ejecutar("SELECT flag_consignacion || ' ' || importe_total FROM cabecera_documento WHERE idtransaccion = @t", "@t", factura)))
+            Assert.Equal({1D, stock}, {pendiente(), Kardex_BL.buscarStock("6000100001", 1)})
+            PantallasFinanzasTests.AnularEnRegDocVentas(CInt(factura))
+            Assert.Equal({3D, stock}, {pendiente(), Kardex_BL.buscarStock("6000100001", 1)})
+        Finally
+            Kardex_BL.Anula(consignacion, 0)
         End Try
     End Sub
 

@@ -339,7 +339,7 @@ Public Class PantallasFinanzasTests
     End Sub
 
     ''' <summary>Reg. Doc. Ventas' list (its menu row): Anular of the document's row, answered Sí.</summary>
-    Private Shared Sub AnularEnRegDocVentas(id As Integer)
+    Friend Shared Sub AnularEnRegDocVentas(id As Integer)
         Using principal As New Principal
             principal.Show()
             Dim lista As Tran_Documento_Venta = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Documento_Venta"))
