@@ -89,7 +89,7 @@ CREATE TABLE torberio_cpe.DDocumento (
   IDDocumento int,
   cTipoDocumentoEmisor varchar(2),
   cNumeroDocumento varchar(20),
-  cOrdenItem varchar(10),
+  cOrdenItem varchar(30),
   vcDescripcionItem varchar(500),
   cUnidadMedida varchar(20),
   vcValorUnitario varchar(20),

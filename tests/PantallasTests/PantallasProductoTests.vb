@@ -52,6 +52,21 @@ Public Class PantallasProductoTests
         End Try
     End Sub
 
+    ''' <summary>Productos (432): a product of the database opened as Editar opens it (its Desc. Complementaria never typed) saves again.</summary>
+    <Fact>
+    Public Sub ManProductoEditGrabaOtraVezUnProductoDeLaBase()
+        Try
+            Using pantalla As New Man_Producto_Edit
+                pantalla.Id_Registro = "6000100002"
+                pantalla.Show()
+                Ctl(pantalla, "btnGrabar").PerformClick()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+        Finally
+            Ejecutar("DELETE FROM torberio_queue.dbo.QUEUE_MQ WHERE queue LIKE 'productos_up%' AND txt LIKE @t", "@t", "%""Codigo_Producto"":""6000100002""%")
+        End Try
+    End Sub
+
     ''' <summary>A product made with its prices as Productos (432) saves it (Producto_BL.Nuevo: LISTA GENERAL's PRECIO PUBLICO and PRECIO
     ''' DISTRIBUIDOR) is sold by the quick sale (93) at its public price, as the seeded products are (it came at 0.00).</summary>
     <Fact>
