@@ -70,7 +70,7 @@ Public Class PantallasProductoTests
     ''' <summary>A product made with its prices as Productos (432) saves it (Producto_BL.Nuevo: LISTA GENERAL's PRECIO PUBLICO and PRECIO
     ''' DISTRIBUIDOR) is sold by the quick sale (93) at its public price, as the seeded products are (it came at 0.00).</summary>
     <Fact>
-    Public Sub Producto_nuevo_con_precios_se_vende_a_su_precio_publico()
+    Public Sub ProductoNuevoConPreciosSeVendeASuPrecioPublico()
         Dim cod = "PF" & (Now.Ticks Mod 100000000).ToString
         Try
             TelviZo.BusinessLogic.Producto_BL.Nuevo(New Producto_BE With {.Codigo_Producto = cod, .Producto = "POLO FINA", .Codigo_UniMed = "01", .Codigo_Categoria = "1",
