@@ -290,12 +290,8 @@ Public Class PantallasFinanzasTests
         Return doc
     End Function
 
-    ''' <summary>Guías Corporativas (192, its menu row): an invoiced guide opened with Editar (ParteEdit) and saved with a new Observación stays
-    ''' invoiced (Facturado, its invoice named) and is not offered again to invoice.</summary>
-    <Fact>
-    Public Sub EditarGuiaFacturadaLaDejaFacturada()
-        Dim guia = GuiaDe(1)
-        Dim doc = FacturaDeGuia(guia)
+    ''' <summary>Guías Corporativas (192, its menu row): Editar of the guide's row (ParteEdit), the change given, then Grabar answered Sí.</summary>
+    Private Shared Sub EditarEnGuiasCorporativas(guia As Integer, cambio As Action(Of ParteEdit))
         General.TB_Estados = Estado_BL.Listar_Todos()
         Using principal As New Principal
             principal.Show()
@@ -305,9 +301,18 @@ Public Class PantallasFinanzasTests
             vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = guia)
             Ctl(lista, "btnEditar").PerformClick()
             Dim edicion = Application.OpenForms.OfType(Of ParteEdit).Single(Function(f) f.IdRegistro = guia)
-            Ctl(edicion, "txtObs").EditValue = "EDITADA"
+            cambio(edicion)
             Confirmando(AddressOf edicion.Grabar)
         End Using
+    End Sub
+
+    ''' <summary>Guías Corporativas (192, its menu row): an invoiced guide opened with Editar (ParteEdit) and saved with a new Observación stays
+    ''' invoiced (Facturado, its invoice named) and is not offered again to invoice.</summary>
+    <Fact>
+    Public Sub EditarGuiaFacturadaLaDejaFacturada()
+        Dim guia = GuiaDe(1)
+        Dim doc = FacturaDeGuia(guia)
+        EditarEnGuiasCorporativas(guia, Sub(edicion) Ctl(edicion, "txtObs").EditValue = "EDITADA")
         Dim fila = Kardex_BL.ListaGuiasCorporativo(Today, Today, "a.idkardex = " & guia).Rows(0)
         Assert.Equal({"EDITADA", "S", CStr(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion = @t", "@t", doc.IdTransaccion))},
                      {CStr(fila("glosa")), CStr(fila("flag_facturado")), CStr(fila("numero_documento_factura"))})
@@ -321,19 +326,10 @@ Public Class PantallasFinanzasTests
         Dim guia = GuiaDe(1, "1000100001", "3000100001", "2000100001")
         FacturaDeGuia(guia, producto:="2000100001")
         Ejecutar("UPDATE kardex SET usuario_creador = 'JPEREZ' WHERE idkardex = @k", "@k", guia) ' made by another user
-        General.TB_Estados = Estado_BL.Listar_Todos()
-        Using principal As New Principal
-            principal.Show()
-            Dim lista As GuiaRemisionCorporativo = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "GuiaRemisionCorporativo"))
-            Terminado(Ctl(lista, "BackgroundWorker1"))
-            Dim vista = Ctl(lista, "GridView1")
-            vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = guia)
-            Ctl(lista, "btnEditar").PerformClick()
-            Dim edicion = Application.OpenForms.OfType(Of ParteEdit).Single(Function(f) f.IdRegistro = guia)
-            Ctl(edicion, "GridView1").FocusedRowHandle = 0
-            Confirmando(AddressOf edicion.Eliminar)
-            Confirmando(AddressOf edicion.Grabar)
-        End Using
+        EditarEnGuiasCorporativas(guia, Sub(edicion)
+                                            Ctl(edicion, "GridView1").FocusedRowHandle = 0
+                                            Confirmando(AddressOf edicion.Eliminar)
+                                        End Sub)
         Assert.Equal({"2000100001 2 1", "JPEREZ"}, {CStr(Ejecutar("SELECT codigo_producto || ' ' || secuencia || ' ' || CAST(cantidad_facturada AS int) FROM detalle_kardex " &
             "WHERE idkardex = @k AND cantidad_facturada > 0", "@k", guia)), CStr(Ejecutar("SELECT usuario_creador FROM kardex WHERE idkardex = @k", "@k", guia))})
     End Sub
