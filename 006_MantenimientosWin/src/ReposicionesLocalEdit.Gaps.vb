@@ -30,7 +30,8 @@ Partial Public Class ReposicionesLocalEdit
             cboPersona.Codigo = BE.IdPersona
             cboAlmacen.Codigo = BE.IdAlmacen
 
-            txtPrioridad.EditValue = BE.Prioridad
+            ' The visible Prioridad is the combo (1-10); txtPrioridad is hidden. A store without one shows it blank.
+            cboPrioridad.SelectedItem = CStr(BE.Prioridad)
             txtCurvaMinima.EditValue = BE.Curva_Minima
             txtCurvaMaxima.EditValue = BE.Curva_Maxima
             txtMarca.EditValue = BE.Marca
@@ -68,9 +69,8 @@ Partial Public Class ReposicionesLocalEdit
             BE.IdSucursal = cboSucursales.Codigo
             BE.IdPersona = cboPersona.Codigo
             BE.IdAlmacen = cboAlmacen.Codigo
-            ' EditValue is converted implicitly here. Text that does not convert throws and ends
-            ' in the error alert, with nothing saved.
-            BE.Prioridad = txtPrioridad.EditValue
+            ' The Prioridad picked in the combo; none picked is 0.
+            BE.Prioridad = Val(cboPrioridad.Text)
             BE.Curva_Minima = txtCurvaMinima.EditValue
             BE.Curva_Maxima = txtCurvaMaxima.EditValue
             BE.IdEmpresa = 1

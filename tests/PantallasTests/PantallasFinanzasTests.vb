@@ -768,20 +768,22 @@ Public Class PantallasFinanzasTests
         Assert.Equal(1250D, CDec(Ejecutar("SELECT SUM(importe) FROM reposicion_local_cuota WHERE idlocal = @l", "@l", tienda.IdLocal)))
     End Sub
 
-    ''' <summary>Local (248): Editar of a store dispatched on Tuesdays lists only that store in Rutas and reads its days from it; a name changed
-    ''' and saved (Grabar) shows in the list.</summary>
+    ''' <summary>Local (248): Editar of a store dispatched on Tuesdays lists only that store in Rutas, reads its days from it and shows its
+    ''' Prioridad; a name and Prioridad changed and saved (Grabar) show in the list and the database.</summary>
     <Fact>
     Public Sub LocalEditaLasRutasDeSuTienda()
-        Dim tienda As New ReposicionesLocal_BE With {.Local = "TIENDA RUTAS " & Now.Ticks, .IdAlmacen = 2, .IdEmpresa = 1, .IdSucursal = 1}
+        Dim tienda As New ReposicionesLocal_BE With {.Local = "TIENDA RUTAS " & Now.Ticks, .IdAlmacen = 2, .IdEmpresa = 1, .IdSucursal = 1, .Prioridad = 3}
         ReposicionesLocal_BL.Nuevo(tienda, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         Ejecutar("UPDATE reposicion_local SET flag_martes = 'S' WHERE idlocal = @l", "@l", tienda.IdLocal)
-        Dim rutas As DataTable = Nothing, despacho As Object = Nothing
+        Dim rutas As DataTable = Nothing, despacho As Object = Nothing, prioridad As String = Nothing
         General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
         Using principal As New Principal, t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
                                    For Each f In Application.OpenForms.OfType(Of ReposicionesLocalEdit).Where(Function(x) x.Visible).ToList()
                                        rutas = Ctl(f, "GridControl1").DataSource
                                        despacho = Ctl(f, "txtRolDespacho").EditValue
+                                       prioridad = Ctl(f, "cboPrioridad").Text
+                                       Ctl(f, "cboPrioridad").SelectedItem = "2"
                                        Ctl(f, "txtLocal").EditValue = tienda.Local & " B"
                                        f.Grabar()
                                        f.Close()
@@ -796,6 +798,8 @@ Public Class PantallasFinanzasTests
             t.Stop()
             Assert.Equal({tienda.IdLocal}, rutas.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IDLOCAL"))))
             Assert.Equal("M", despacho)
+            Assert.Equal("3", prioridad)
+            Assert.Equal(2, Ejecutar("SELECT prioridad FROM reposicion_local WHERE idlocal = @l", "@l", tienda.IdLocal))
             Assert.Equal(tienda.Local & " B", DirectCast(Ctl(lista, "GridControl1").DataSource, DataTable).Select("idlocal = " & tienda.IdLocal)(0)("local"))
         End Using
     End Sub
