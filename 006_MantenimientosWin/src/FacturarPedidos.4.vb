@@ -111,7 +111,7 @@ Partial Public Class FacturarPedidos
     Public Sub movimientoDocumentoMasivo(BEx As Documento_Transaccion_BE, payment_gateway As String)
 
         ' A payment_gateway of Nothing throws on ToString. The upper-casing makes "mercado_pago"
-        ' match too. Any other gateway leaves BEmovimiento as it was.
+        ' match too. Any other gateway empties BEmovimiento, so that order saves no payment line.
         Dim payment_gatewayMAY As String = payment_gateway.ToString.ToUpper
         Select Case payment_gatewayMAY
             Case "MERCADO_PAGO"
@@ -165,6 +165,7 @@ Partial Public Class FacturarPedidos
 
                 BEmovimiento.Add(detPago)
             Case Else
+                BEmovimiento = New List(Of Documento_Transaccion_BE.MovimientoBE)
 
         End Select
 

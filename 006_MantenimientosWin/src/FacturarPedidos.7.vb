@@ -133,6 +133,8 @@ Partial Public Class FacturarPedidos
             movBE.flag_predeterminado = "S"
             BEmovimiento.Add(movBE)
 
+        Else
+            BEmovimiento = New List(Of Documento_Transaccion_BE.MovimientoBE)
         End If
 
     End Sub

@@ -143,6 +143,37 @@ Public Class PantallasComercialPedidosTests
         End Try
     End Sub
 
+    ''' <summary>A web order paid through another gateway, invoiced in 64 after one paid through Mercado Pago, saves no payment line (it took
+    ''' the earlier order's 019 line, as if collected).</summary>
+    <Fact>
+    Public Sub FacturarPedidosNoDaAlPedidoDeOtraPasarelaElPagoDelAnterior()
+        Dim BL As New Pedidos_BL
+        Dim ped = {"mercado_pago", "visa_net"}.Select(Function(g)
+                                                          Dim BE As New Pedidos_BE With {.IDPERSONA = 15, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2,
+                                                              .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .PAYMENT_GATEWAY = g, .IMPORTE_TOTAL = 59, .Detalles = New List(Of Pedidos_BE.DetalleBE)(
+                                                              {New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 1, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 59}})}
+                                                          BL.nuevo(BE) : BL.envioAprobacion(BE.IDPEDIDO, "ADMIN") : BL.aprobarPedido(BE.IDPEDIDO, 0)
+                                                          Return BE.IDPEDIDO
+                                                      End Function).ToArray()
+        Dim pagos = "SELECT string_agg(m.codigo_forma_pagoventa || ' ' || m.importe, ',') FROM movimiento_documento m JOIN detalle_documento d ON d.idtransaccion = m.idtransaccion WHERE d.idpedido = @p"
+        Try
+            Using pantalla As New FacturarPedidos
+                Facturar(pantalla, ped(0), "001")
+                Facturar(pantalla, ped(1), "001")
+            End Using
+            Assert.Equal("019 59.00", Ejecutar(pagos, "@p", ped(0)))
+            Assert.Equal(DBNull.Value, Ejecutar(pagos, "@p", ped(1)))
+        Finally
+            For Each p In ped
+                Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", p)
+                Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", p)
+                Ejecutar("DELETE FROM detalle_documento WHERE idpedido = @p", "@p", p)
+                Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", p)
+                Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", p)
+            Next
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PedidosTortevexProcesoCreaElPedidoDeLaTiendaYSuGuiaSeFacturaASusPrecios()
         Dim orden = CStr(Now.Ticks Mod 1000000000)
