@@ -47,7 +47,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.kardex (
     codigo_transportista int, direccion_entrega varchar(250), codigo_documento_factura varchar(3), numero_documento_factura varchar(50),
     flag_recepcionado varchar(1) DEFAULT 'N', obs_recepcionado varchar(500), flag_consignacion varchar(1) DEFAULT 'N', flag_impreso varchar(1) DEFAULT 'N',
     flag_enviado_cola varchar(1) DEFAULT 'N', flag_voucher varchar(1) DEFAULT 'N', idvoucher int, folio varchar(50), glosa varchar(500),
-    codigo_estado varchar(2) DEFAULT '01', usuario_creador varchar(50), idauditoria int DEFAULT 0);
+    codigo_forpag varchar(5), flag_precio_imponible varchar(1), codigo_estado varchar(2) DEFAULT '01', usuario_creador varchar(50), idauditoria int DEFAULT 0);
 CREATE TABLE IF NOT EXISTS mb_demo.detalle_kardex (
     idkardex int, secuencia int, codigo_producto varchar(50), codigo_unimed varchar(10), cantidad numeric(18,4) DEFAULT 0,
     precio_unitario numeric(18,6) DEFAULT 0, costo_movimiento numeric(18,6) DEFAULT 0, costo_movimientod numeric(18,6) DEFAULT 0,

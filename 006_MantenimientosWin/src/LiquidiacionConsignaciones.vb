@@ -346,6 +346,7 @@ Public Class LiquidiacionConsignaciones
     Public Sub facturacion(codigo_documento As String)
         Dim tran_detalle As New DataTable
         Dim codigo_moneda As String = ""
+        Dim flag_precio_imponible As String = "N"
         tran_detalle = Documento_Transaccion_BL.Listar_Todos_Detalles(0)
         Dim tran_row As DataRow
         Dim k_serie As Integer
@@ -365,8 +366,9 @@ Public Class LiquidiacionConsignaciones
         Dim rowsa() As DataRow = TBDet.Select("ok='" & True & "'")
         For Each rowcab As DataRow In rowsa
             tran_row = tran_detalle.NewRow
-            ' The document takes the currency of the last checked row.
+            ' The document takes the currency and the IGV basis (prices with IGV or not) of the last checked row.
             codigo_moneda = rowcab("codigo_moneda")
+            flag_precio_imponible = rowcab("flag_precio_imponible")
             tran_row("idkardex") = rowcab("idkardex")
             tran_row("codigo_producto") = rowcab("codigo_producto")
             tran_row("producto") = rowcab("producto")
@@ -417,6 +419,8 @@ Public Class LiquidiacionConsignaciones
         VistaFactura.padre = Me
 
         VistaFactura.Show()
+        ' Its Inicio starts a new document with prices including IGV: the lines are billed on the consignment's basis.
+        VistaFactura.chIncluyeIGV.EditValue = flag_precio_imponible
     End Sub
     Private Sub cboClientes_Actualizado(Valor As String) Handles cboClientes.Actualizado
         actualizar()

@@ -10,7 +10,7 @@ Public Class Kardex_BL
         "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha, a.fecha_traslado, a.idmovimiento, " &
         "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, COALESCE(NULLIF(a.nombre, ''), (SELECT pp.persona FROM persona pp WHERE pp.idpersona = a.idpersona)) AS persona, a.codigo_moneda, (SELECT mo.abreviado FROM moneda mo WHERE mo.codigo_moneda = a.codigo_moneda) AS mon, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
         "a.idkardex_referencia, a.idkardex_origen, COALESCE(a.idkardex_destino, 0) AS idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, a.iddistribucion, " &
-        "a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, " &
+        "a.idvendedor, a.codigo_forpag, a.flag_precio_imponible, a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, " &
         "(SELECT dr.documento FROM documento dr WHERE dr.codigo_documento = a.codigo_documento_factura) AS documento_referencia, a.flag_recepcionado, a.obs_recepcionado, " &
         "a.flag_consignacion, a.flag_impreso, a.folio, a.glosa, a.codigo_estado, e.estado, a.idvoucher, a.usuario_creador, a.idauditoria, " &
         "dk.cantidad, dk.cantidad_facturada, dk.flag_facturado, dk.flag_facturado AS flag_facturacion " &
@@ -132,13 +132,13 @@ Public Class Kardex_BL
         BE.IdKardex = l.Insertar("INSERT INTO kardex (idempresa, idalmacen, codigo_documento, numero_serie, numero_documento, fecha, fecha_traslado, idmovimiento, " &
             "tipo_movimiento, tipo_persona, idpersona, nombre, codigo_moneda, tipo_cambio_almacen, idalmacen_origen, idalmacen_destino, idkardex_referencia, " &
             "idkardex_origen, idkardex_consignacion, idtransaccion, idreposicion, idtransformacion, idinventario, idvendedor, idobra, idot, codigo_transportista, " &
-            "direccion_entrega, codigo_documento_factura, numero_documento_factura, flag_consignacion, folio, glosa, codigo_estado, usuario_creador, idauditoria, iddistribucion) VALUES " &
+            "direccion_entrega, codigo_documento_factura, numero_documento_factura, flag_consignacion, folio, glosa, codigo_estado, usuario_creador, idauditoria, iddistribucion, codigo_forpag, flag_precio_imponible) VALUES " &
             "(COALESCE(NULLIF(@idempresa, 0), @emp), @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, @Fecha, @Fecha_traslado, @IdMovimiento, " &
             "@Tipo_movimiento, @Tipo_Persona, @IdPersona, @Nombre, @Codigo_Moneda, @Tipo_Cambio_Almacen, NULLIF(@idalmacen_origen, 0), NULLIF(@Idalmacen_destino, 0), " &
             "NULLIF(@ref, 0), NULLIF(@Idkardex_origen, 0), NULLIF(@Idkardex_consignacion, 0), NULLIF(@Idtransaccion, 0), NULLIF(@idreposicion, 0), " &
             "NULLIF(@Idtransformacion, 0), NULLIF(@Idinventario, 0), NULLIF(@Idvendedor, 0), NULLIF(@Idobra, 0), NULLIF(@IDOT, 0), @Codigo_Transportista, " &
             "@Direccion_entrega, @Codigo_Documento_Factura, @Numero_Documento_Factura, COALESCE(@Flag_consignacion, 'N'), @folio, @Glosa, @Codigo_Estado, @u, @IdAuditoria, " &
-            "COALESCE(CAST(NULLIF(@Iddistribucion, '') AS int), 0))",
+            "COALESCE(CAST(NULLIF(@Iddistribucion, '') AS int), 0), @Codigo_forpag, @flag_precio_imponible)",
             Datos.DeBE(BE, "@emp", Datos.IdEmpresa(), "@u", Datos.Usuario(), "@ref", 0))
         Dim n = 0
         For Each d In If(BE.Detalles, New List(Of Kardex_BE.DetalleBE))
@@ -461,7 +461,8 @@ Public Class Kardex_BL
         Return Datos.Tabla("SELECT d.idkardex, d.secuencia, f.idalmacen, f.fecha AS fecha_emision, CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS documento, " &
             "CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS guia_remision, f.nombre AS persona, f.codigo_moneda, d.codigo_producto, p.producto, " &
             "d.codigo_unimed, (SELECT u.codigo_tributario FROM unidad_medida u WHERE u.codigo_unimed = d.codigo_unimed) AS codigo_unimed_sunat, d.cantidad - d.cantidad_facturada - d.cantidad_devuelta AS cantidad, d.cantidad_devuelta, d.cantidad_facturada, d.precio_unitario, d.costo_movimiento / NULLIF(d.cantidad, 0) AS costo_unit_soles, " &
-            "d.costo_movimientod / NULLIF(d.cantidad, 0) AS costo_unit_dolares, 0 AS porc_descuento, d.importe_subtotal, d.importe_impuesto, d.importe_total, p.flag_inafecto FROM kardex f JOIN detalle_kardex d ON d.idkardex = f.idkardex " &
+            "d.costo_movimientod / NULLIF(d.cantidad, 0) AS costo_unit_dolares, d.porc_descuento, d.importe_subtotal, d.importe_impuesto, CAST(0 AS numeric(18,2)) AS importe_total, p.flag_inafecto, " &
+            "COALESCE(f.flag_precio_imponible, 'N') AS flag_precio_imponible FROM kardex f JOIN detalle_kardex d ON d.idkardex = f.idkardex " &
             "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE f.idpersona = @p AND f.flag_consignacion = 'S' AND f.tipo_movimiento = 'S' AND f.codigo_estado <> '05'" &
             Datos.Filtro(Filtro) & " ORDER BY f.fecha, d.idkardex, d.secuencia", "@p", Id(IdPersona))
     End Function

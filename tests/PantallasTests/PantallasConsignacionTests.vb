@@ -87,4 +87,50 @@ Public Class PantallasConsignacionTests
         End Try
     End Sub
 
+    ''' <summary>A consignment saved with its seller, payment and prices without IGV (flag_precio_imponible S), one line at 10 % off: 25's Ver Documento
+    ''' shows them as saved; 25 shows the line's discount and a Total only for what is ticked; Genera Factura bills AGUA 5 x 3.00, JEAN 2 x 80.00 and
+    ''' ZAPATILLA 1 x 140.00 at 10 % off as the consignment does: 301.00 before IGV, 355.18 with it.</summary>
+    <Fact>
+    Public Sub Liquidacion_factura_la_consignacion_sin_igv_con_su_descuento()
+        Dim linea = Function(producto As String, cantidad As Decimal, precio As Decimal, descuento As Decimal) New Kardex_BE.DetalleBE With {.Codigo_Producto = producto,
+            .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = cantidad, .Precio_Unitario = precio, .Porc_descuento = descuento,
+            .Importe_subtotal = cantidad * precio * (100 - descuento) / 100, .Importe_impuesto = Math.Round(cantidad * precio * (100 - descuento) * 0.18D / 100, 2),
+            .Importe_total = Math.Round(cantidad * precio * (100 - descuento) * 1.18D / 100, 2)}
+        Dim consignacion = Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
+            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Idvendedor = 1, .Codigo_forpag = "002", .flag_precio_imponible = "S",
+            .Detalles = New List(Of Kardex_BE.DetalleBE) From {linea("3000100001", 5, 3, 0), linea("1000100002", 3, 80, 0), linea("2000100001", 2, 140, 10)}})
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim liquidacion As LiquidiacionConsignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "LiquidiacionConsignaciones"))
+                Ctl(liquidacion, "deFechaFin").EditValue = Today.AddDays(1)
+                Ctl(liquidacion, "cboClientes").Codigo = "15"
+                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
+                Dim vista = Ctl(liquidacion, "gvLiquidacion"), celdas = CType(Ctl(liquidacion, "gcLiquidacion"), Control).Controls.OfType(Of DataGridView)().Single()
+                Dim fila = Function(producto As String) Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion AndAlso
+                                                                                                        CStr(vista.GetRowCellValue(i, "codigo_producto")) = producto)
+                ' Ver Documento reopens the consignment.
+                vista.FocusedRowHandle = fila("2000100001")
+                Ctl(liquidacion, "btnDocumento").PerformClick()
+                Using consignada = Application.OpenForms.OfType(Of ConsignacionEdit).Last()
+                    Assert.Equal({"1", "002", "S"}, {CStr(Ctl(consignada, "cboVendedor").Codigo), CStr(Ctl(consignada, "cbFormaPago").EditValue), CStr(Ctl(consignada, "chIncluyeIGV").EditValue)})
+                End Using
+                Assert.Equal({10D, 0D}, {CDec(vista.GetRowCellValue(fila("2000100001"), "porc_descuento")), CDec(vista.GetRowCellValue(fila("2000100001"), "importe_total"))})
+                For Each facturar In {("3000100001", 5D), ("1000100002", 2D), ("2000100001", 1D)}
+                    vista.FocusedRowHandle = fila(facturar.Item1)
+                    Marcar(celdas.Rows(vista.FocusedRowHandle).Cells(vista.VisibleColumns.IndexOf(vista.Columns("ok"))))
+                    vista.SetFocusedRowCellValue("por_facturar", facturar.Item2)
+                Next
+                Assert.Equal(126D, CDec(vista.GetRowCellValue(fila("2000100001"), "importe_total")))
+                Ctl(liquidacion, "btnFactura").PerformClick()
+                Confirmando(AddressOf Application.OpenForms.OfType(Of Tran_Documento_Venta_Edit).Last().Grabar)
+            End Using
+            Dim factura = Ejecutar("SELECT MAX(idtransaccion) FROM detalle_documento WHERE idkardex = @k", "@k", consignacion)
+            Assert.Equal("355.18 126.00", CStr(Ejecutar("SELECT c.importe_total || ' ' || d.importe_subtotal FROM cabecera_documento c JOIN detalle_documento d ON d.idtransaccion = c.idtransaccion " &
+                                                        "WHERE c.idtransaccion = @t AND d.codigo_producto = '2000100001'", "@t", factura)))
+        Finally
+            Kardex_BL.Anula(consignacion, 0)
+        End Try
+    End Sub
+
 End Class
