@@ -275,7 +275,9 @@ Public Class Producto_BL
         Dim cols = Columnas.Replace(", idauditoria", "")
         If Nuevo Then
             BE.IdAuditoria = l.Auditar(0, "CREACION")
-            l.Ejecutar("INSERT INTO producto (" & cols & ", idauditoria) VALUES (" & String.Join(", ", Array.ConvertAll(cols.Split(","c), Function(k) "@" & k.Trim())) & ", @IdAuditoria)",
+            ' a flag the screen doesn't set (Nothing) takes its column's default, as Producto (208) leaves the donation and bag-tax flags
+            l.Ejecutar("INSERT INTO producto (" & cols & ", idauditoria) VALUES (" & String.Join(", ", Array.ConvertAll(cols.Split(","c), Function(k) If(k.Trim().StartsWith("flag_") AndAlso
+                       CallByName(BE, k.Trim(), CallType.Get) Is Nothing, "DEFAULT", "@" & k.Trim()))) & ", @IdAuditoria)",
                        Datos.DeBE(BE, p))
         Else
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "MODIFICACION")
@@ -296,6 +298,9 @@ Public Class Producto_BL
             Next
         End If
         If BE.ListaPrecios IsNot Nothing Then
+            ' a row taken out of the screen's grid is gone from the product's lists
+            l.Ejecutar("DELETE FROM lista_precio_detalle WHERE codigo_producto = @c" & String.Concat(BE.ListaPrecios.Select(Function(x, i) " AND NOT (idlista = @l" & i & " AND idprecio = @p" & i & ")")),
+                       New Object() {c, BE.Codigo_Producto}.Concat(BE.ListaPrecios.SelectMany(Function(x, i) New Object() {"@l" & i, x.Idlista, "@p" & i, x.Idprecio})).ToArray())
             ' a price row keeps what the screen doesn't edit (its offers, discounts and distributor price)
             For Each x In BE.ListaPrecios
                 l.Ejecutar("UPDATE lista_precio_detalle SET precio = @Precio, porc_descuento = @Descuento WHERE idlista = @Idlista AND idprecio = @Idprecio AND codigo_producto = @c", Datos.DeBE(x, c, BE.Codigo_Producto))

@@ -76,17 +76,94 @@ Public Class PantallasProductoTests
             TelviZo.BusinessLogic.Producto_BL.Nuevo(New Producto_BE With {.Codigo_Producto = cod, .Producto = "POLO FINA", .Codigo_UniMed = "01", .Codigo_Categoria = "1",
                 .Codigo_Linea = "2", .Codigo_SubLinea = "1", .Tipo_Producto = 1, .Flag_Inafecto = "N", .flag_donacion = "N", .flag_icbper = "N", .Flag_No_Kardex = "N", .ListaPrecios = New List(Of Producto_BE.ListaPreciosBE)({
                 New Producto_BE.ListaPreciosBE With {.Idlista = 1, .Idprecio = 1, .Precio = 59.9D}, New Producto_BE.ListaPreciosBE With {.Idlista = 1, .Idprecio = 2, .Precio = 45D}})})
-            Using principal As New Principal
-                principal.Show()
-                Dim pantalla = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
-                Ctl(pantalla, "busGeneral").Codigo = cod
-                Dim linea = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & cod & "'").Single()
-                Assert.Equal(59.9D, CDec(linea("precio_unitario")))
-            End Using
+            Assert.Equal(59.9D, CDec(LineaDeVentaRapida(cod)("precio_unitario")))
         Finally
             Ejecutar("DELETE FROM lista_precio_detalle WHERE codigo_producto = @c", "@c", cod)
             Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", cod)
         End Try
     End Sub
+
+    ''' <summary>A model and its size made in Producto (208), the size priced in Productos (432), is sold by the quick sale (93) at its price
+    ''' with its tax: the flags 208 doesn't set were saved NULL, not the columns' 'N', and the sale's line came with no price or tax.</summary>
+    <Fact>
+    Public Sub HijoHechoEnProductoConPrecioEnProductosSeVendeASuPrecioConImpuesto()
+        Dim padre As String = Nothing
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "ProductoEdit_PT_Welribex"))
+                For Each d In {("cbCategoria", CObj(1)), ("cbLinea", 2), ("cbSubLinea", 1), ("cbUnidadMedida", "01"), ("txtCodDiseno", "Z" & (Now.Ticks Mod 100000).ToString)}
+                    Ctl(pantalla, d.Item1).EditValue = d.Item2
+                Next
+                Ctl(pantalla, "cboTemporada").Codigo = "8"
+                ' COLORES PT AZUL by TALLAS PT L; the brand, picked last, makes the code and the children
+                For Each g In {("cboColores", "gvColores", "2805", "AZUL"), ("cboTallas", "gvTallas", "2804", "L")}
+                    Ctl(pantalla, g.Item1).Codigo = g.Item3
+                    Dim vista = Ctl(pantalla, g.Item2)
+                    vista.SetRowCellValue(Enumerable.Range(0, vista.RowCount).First(Function(i) CStr(vista.GetRowCellValue(i, "item")) = g.Item4), "ok", True)
+                Next
+                Ctl(pantalla, "cbMarca").EditValue = 1
+                padre = Ctl(pantalla, "txtPadre").EditValue
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Using pantalla As New Man_Producto_Edit
+                pantalla.Id_Registro = padre & "AZL"
+                pantalla.Show()
+                Ctl(pantalla, "cbTipoProducto").EditValue = 1
+                Ctl(pantalla, "XtratabControl1").SelectedTabPage = Ctl(pantalla, "tabPrecios")
+                Ctl(pantalla, "cboListaPrecios").Codigo = "1"
+                Ctl(pantalla, "cboTipoPrecio").Codigo = "1"
+                Ctl(pantalla, "txtPrecio").EditValue = 79.9D
+                Ctl(pantalla, "btnAgregar").PerformClick()
+                Ctl(pantalla, "btnGrabar").PerformClick()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+            Dim linea = LineaDeVentaRapida(padre & "AZL")
+            Assert.Equal({79.9D, 12.19D}, {CDec(linea("precio_unitario")), Math.Round(CDec(linea("importe_impuesto")), 2)})
+        Finally
+            Ejecutar("DELETE FROM torberio_queue.dbo.QUEUE_MQ WHERE queue LIKE 'productos_up%' AND txt LIKE @t", "@t", "%""Codigo_Producto"":""" & padre & "AZL""%")
+            Ejecutar("DELETE FROM lista_precio_detalle WHERE codigo_producto = @c", "@c", padre & "AZL")
+            Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto IN (SELECT codigo_producto FROM producto WHERE codigo_padre = @c OR codigo_producto = @c)", "@c", If(padre, ""))
+            Ejecutar("DELETE FROM producto WHERE codigo_padre = @c OR codigo_producto = @c", "@c", If(padre, ""))
+        End Try
+    End Sub
+
+    ''' <summary>Productos (432): a price row deleted from the prices grid is gone from the product's lists once saved (it stayed, and came back
+    ''' on reopening); the row kept is updated in place, keeping its offer.</summary>
+    <Fact>
+    Public Sub ManProductoEditBorraElPrecioQuitadoDeLaGrilla()
+        Dim cod = "PQ" & (Now.Ticks Mod 100000000).ToString
+        Try
+            TelviZo.BusinessLogic.Producto_BL.Nuevo(New Producto_BE With {.Codigo_Producto = cod, .Producto = "POLO FINA", .Producto2 = "", .Codigo_UniMed = "01", .Codigo_Categoria = "1",
+                .Codigo_Linea = "2", .Codigo_SubLinea = "1", .Tipo_Producto = 1, .ListaPrecios = New List(Of Producto_BE.ListaPreciosBE)({
+                New Producto_BE.ListaPreciosBE With {.Idlista = 1, .Idprecio = 1, .Precio = 34.9D}, New Producto_BE.ListaPreciosBE With {.Idlista = 1, .Idprecio = 2, .Precio = 27.5D}})})
+            Ejecutar("UPDATE lista_precio_detalle SET precio_oferta = 29.9 WHERE codigo_producto = @c AND idprecio = 1", "@c", cod)
+            Using pantalla As New Man_Producto_Edit
+                pantalla.Id_Registro = cod
+                pantalla.Show()
+                Ctl(pantalla, "XtratabControl1").SelectedTabPage = Ctl(pantalla, "tabPrecios")
+                Dim vista = Ctl(pantalla, "gvPrecios")
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idprecio")) = 2)
+                Ctl(pantalla, "btnEliminar").PerformClick()
+                Ctl(pantalla, "btnGrabar").PerformClick()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+            Assert.Equal("1 34.9000 29.9000", Ejecutar("SELECT string_agg(idprecio || ' ' || precio || ' ' || precio_oferta, ',') FROM lista_precio_detalle WHERE codigo_producto = @c", "@c", cod))
+        Finally
+            Ejecutar("DELETE FROM torberio_queue.dbo.QUEUE_MQ WHERE queue LIKE 'productos_up%' AND txt LIKE @t", "@t", "%""Codigo_Producto"":""" & cod & """%")
+            Ejecutar("DELETE FROM lista_precio_detalle WHERE codigo_producto = @c", "@c", cod)
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", cod)
+        End Try
+    End Sub
+
+    ''' <summary>The line the quick sale (93, from the menu) makes of the product found by its code.</summary>
+    Private Shared Function LineaDeVentaRapida(cod As String) As DataRow
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Ctl(pantalla, "busGeneral").Codigo = cod
+            Return CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & cod & "'").Single()
+        End Using
+    End Function
 
 End Class
