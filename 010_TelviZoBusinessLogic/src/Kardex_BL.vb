@@ -468,15 +468,17 @@ Public Class Kardex_BL
     End Function
 
     ''' <summary>Settles consigned lines with the document just made from them: each line of Kardex names (Idkardex) the consignment exit it
-    ''' comes from; with a sale (IdTransaccion) its quantity is invoiced, otherwise (a return, document IdKardex) it is returned.</summary>
+    ''' comes from; with a sale (IdTransaccion) its quantity is invoiced, otherwise (a return, document IdKardex) it is returned; each is kept in
+    ''' detalle_kardex_movimiento, whose returns and sales Partes de Salida (consignaciones) lists under the exit.</summary>
     Public Shared Sub movimientoKardex(ByVal Kardex As Kardex_BE, ByVal IdKardex As Object, ByVal IdTransaccion As Object)
         If Kardex Is Nothing OrElse Kardex.Detalles Is Nothing Then Return
         Dim col = If(Id(IdTransaccion) > 0, "cantidad_facturada", "cantidad_devuelta")
         Using l As New Datos.Lote()
             For Each d In Kardex.Detalles
                 If d.Idkardex <= 0 Then Continue For
-                l.Ejecutar("UPDATE detalle_kardex SET " & col & " = " & col & " + @c, idkardex_referencia = COALESCE(NULLIF(@ref, 0), idkardex_referencia) " &
-                           "WHERE idkardex = @k AND codigo_producto = @p", "@c", d.Cantidad, "@ref", Id(IdKardex), "@k", d.Idkardex, "@p", d.Codigo_Producto)
+                l.Ejecutar("UPDATE detalle_kardex SET " & col & " = " & col & " + @c WHERE idkardex = @k AND codigo_producto = @p", "@c", d.Cantidad, "@k", d.Idkardex, "@p", d.Codigo_Producto)
+                l.Ejecutar("INSERT INTO detalle_kardex_movimiento (idkardex, codigo_producto, cantidad, idkardex_referencia, idtransaccion_referencia) VALUES (@k, @p, @c, NULLIF(@ref, 0), NULLIF(@t, 0))",
+                           "@k", d.Idkardex, "@p", d.Codigo_Producto, "@c", d.Cantidad, "@ref", Id(IdKardex), "@t", Id(IdTransaccion))
                 l.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", d.Idkardex)
                 ' The exit invoiced names its latest invoice (Guías Corporativas' Nro Doc. Referencia); the sale's lines name the exit (DevolverGuias).
                 If Id(IdTransaccion) > 0 Then l.Ejecutar("UPDATE kardex SET codigo_documento_factura = c.codigo_documento, numero_documento_factura = c.documento " &
@@ -496,7 +498,8 @@ Public Class Kardex_BL
     End Sub
 
     ''' <summary>The sale IdTransaccion, live, annulled or deleted gives back to invoicing what each of its lines took from the exit it names
-    ''' (detalle_documento.idkardex): its quantity from that exit's line of its product; the exit then names its latest other live invoice, or none.</summary>
+    ''' (detalle_documento.idkardex): its quantity from that exit's line of its product; the exit then names its latest other live invoice, or none,
+    ''' and no longer lists the sale (detalle_kardex_movimiento).</summary>
     Friend Shared Sub DevolverGuias(l As Datos.Lote, IdTransaccion As Integer)
         Const Lineas As String = "FROM detalle_documento x JOIN cabecera_documento c ON c.idtransaccion = x.idtransaccion WHERE x.idtransaccion = @id AND c.codigo_estado <> '05' AND x.idkardex > 0"
         Const Guias As String = "(SELECT x.idkardex " & Lineas & ")"
@@ -506,6 +509,7 @@ Public Class Kardex_BL
         l.Ejecutar("UPDATE kardex SET (codigo_documento_factura, numero_documento_factura) = (SELECT COALESCE(MAX(v.codigo_documento), ''), COALESCE(MAX(v.documento), '') " &
                    "FROM cabecera_documento v WHERE v.idtransaccion = (SELECT MAX(y.idtransaccion) FROM detalle_documento y JOIN cabecera_documento z ON z.idtransaccion = y.idtransaccion " &
                    "WHERE y.idkardex = kardex.idkardex AND y.idtransaccion <> @id AND z.codigo_estado <> '05')) WHERE idkardex IN " & Guias, "@id", IdTransaccion)
+        l.Ejecutar("DELETE FROM detalle_kardex_movimiento WHERE idtransaccion_referencia = @id", "@id", IdTransaccion)
     End Sub
 
     Public Shared Function Listar_Rotulo(ByVal IdKardex As Object, ByVal Filtro As Object) As DataTable

@@ -133,4 +133,59 @@ Public Class PantallasConsignacionTests
         End Try
     End Sub
 
+    ''' <summary>Partes de Salida (36, its menu row): a consignment of 3, 2 invoiced with Genera Factura and 1 returned with Genera Devolución in
+    ''' Liquidación de Consignaciones (25); its row clicked in 36 shows no Error, that return under Devoluciones, that invoice under Documentos de
+    ''' Venta and no guide; the invoice annulled in Reg. Doc. Ventas (51), it is gone from Documentos de Venta.</summary>
+    <Fact>
+    Public Sub Partes_de_salida_muestra_la_devolucion_y_la_factura_de_la_consignacion()
+        Dim consignacion = Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
+            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100001",
+            .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 3, .Precio_Unitario = 15, .Importe_subtotal = 38.14D, .Importe_impuesto = 6.86D, .Importe_total = 45}}})
+        Dim devolucion = 0
+        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim liquidacion As LiquidiacionConsignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "LiquidiacionConsignaciones"))
+                Ctl(liquidacion, "deFechaFin").EditValue = Today.AddDays(1)
+                Ctl(liquidacion, "cboClientes").Codigo = "15"
+                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
+                Dim vista = Ctl(liquidacion, "gvLiquidacion"), celdas = CType(Ctl(liquidacion, "gcLiquidacion"), Control).Controls.OfType(Of DataGridView)().Single()
+                Dim Fila = Sub() vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
+                Fila()
+                Marcar(celdas.Rows(vista.FocusedRowHandle).Cells(vista.VisibleColumns.IndexOf(vista.Columns("ok"))))
+                vista.SetFocusedRowCellValue("por_facturar", 2D)
+                Ctl(liquidacion, "btnFactura").PerformClick()
+                Confirmando(AddressOf Application.OpenForms.OfType(Of Tran_Documento_Venta_Edit).Last().Grabar)
+                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
+                Fila()
+                vista.SetFocusedRowCellValue("por_devolver", 1D)
+                Confirmando(Sub() Ctl(liquidacion, "btnDevolucion").PerformClick())
+                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
+                devolucion = CInt(Ejecutar("SELECT MAX(idkardex) FROM kardex WHERE codigo_documento = '007' AND idpersona = 15 AND flag_consignacion = 'S'"))
+                Dim factura = CInt(Ejecutar("SELECT MAX(idtransaccion) FROM detalle_documento WHERE idkardex = @k", "@k", consignacion))
+
+                Dim partes As consignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "consignaciones"))
+                Terminado(Ctl(partes, "BackgroundWorker1"))
+                Dim lista = DirectCast(Ctl(partes, "gcConsignaciones").DataSource, DataTable)
+                Dim Grilla = Function(nombre As String, campo As String) DirectCast(Ctl(partes, nombre).DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(campo))).ToArray()
+                Dim antes = Errores()
+                Ctl(partes, "gvConsignaciones").FocusedRowHandle = lista.Rows.IndexOf(lista.Select("idkardex = " & consignacion)(0))
+                partes.detalles()
+                Terminado(Ctl(partes, "BackgroundWorker2"))
+                Assert.Empty(Errores().Except(antes))
+                Assert.Equal({devolucion}, Grilla("gcDevoluciones", "idkardex"))
+                Assert.Equal({factura}, Grilla("gcVentas", "idtransaccion"))
+                Assert.Empty(Grilla("gcGuias", "idkardex"))
+                PantallasFinanzasTests.AnularEnRegDocVentas(factura)
+                partes.detalles()
+                Terminado(Ctl(partes, "BackgroundWorker2"))
+                Assert.Empty(Grilla("gcVentas", "idtransaccion"))
+            End Using
+        Finally
+            Kardex_BL.Anula(devolucion, 0)
+            Kardex_BL.Anula(consignacion, 0)
+        End Try
+    End Sub
+
 End Class
