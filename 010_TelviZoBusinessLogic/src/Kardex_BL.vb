@@ -26,6 +26,7 @@ Public Class Kardex_BL
         "d.precio_unitario, d.costo_movimiento, d.costo_movimientod, d.precio_venta, d.importe_total, d.idorden, d.idrequerimiento, d.idsolicitud, d.idpedido, " &
         "d.idseparacion, d.idkardex_referencia, d.idmaquinaria, d.partida, d.numero_lote, d.glosa_detalle, d.cantidad_facturada, d.cantidad_devuelta, d.codigo_estado, " &
         "d.porc_descuento, d.cantidad * d.precio_unitario * d.porc_descuento / 100 AS descuento, d.importe_subtotal, d.importe_impuesto, d.glosa_detalle AS glosa, d.idkardex_referencia AS idguia, " &
+        "(SELECT CAST(g.numero_serie AS varchar(10)) || '-' || CAST(g.numero_documento AS varchar(20)) FROM kardex g WHERE g.idkardex = d.idkardex_referencia) AS guia_remision, " &
         "k.idalmacen, k.fecha, k.tipo_movimiento, k.codigo_documento, k.numero_serie, k.numero_documento, p.codigo_barras, p.codigo_padre, p.color, p.talla, p.producto_padre AS generico, p.flag_inafecto, p.flag_no_kardex, p.codigo_caja, p.codigo_botella, " &
         "CAST(NULL AS varchar(50)) AS codigo_producto_conversion, CAST(NULL AS varchar(50)) AS codigo_compra, CAST(NULL AS varchar(20)) AS cuenta_consumo, " &
         "CAST(NULL AS varchar(20)) AS cuenta_costo, 0 AS iditem_frente, d.cantidad AS cajas, CAST(0 AS numeric(18,4)) AS botellas, " &
@@ -296,8 +297,14 @@ Public Class Kardex_BL
         End Using
     End Function
 
+    ''' <summary>Deletes the document's lines, and gives back to the balances (almacen_saldo) what they moved.</summary>
     Public Shared Function eliminaDetalles(ByVal IdKardex As Object) As Boolean
-        Return Datos.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", Id(IdKardex)) >= 0
+        Using l As New Datos.Lote()
+            Saldos(l, Id(IdKardex), -1)
+            Dim n = l.Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", Id(IdKardex))
+            l.Confirmar()
+            Return n >= 0
+        End Using
     End Function
 
     ''' <summary>Receives a document sent to the warehouse (a transfer in transit): flag_recepcionado S with the observation.</summary>
@@ -438,12 +445,12 @@ Public Class Kardex_BL
         Return Actualiza(BE, Nothing, Nothing)
     End Function
 
-    ''' <summary>Links the consignment lines given (idkardex, secuencia, idkardex_referencia) to the documents that settled them.</summary>
+    ''' <summary>Links the consignment lines given (idkardex, codigo_producto) to the guide (idguia) that Generar Guías made for them.</summary>
     Public Shared Function actualizaReferenciaConsignacion(ByVal Tabla As DataTable) As Boolean
         Using l As New Datos.Lote()
             For Each r As DataRow In Tabla.Rows
-                l.Ejecutar("UPDATE detalle_kardex SET idkardex_referencia = @ref WHERE idkardex = @k AND (@s = 0 OR secuencia = @s)", "@k", Id(r("idkardex")),
-                           "@s", If(Tabla.Columns.Contains("secuencia"), Id(r("secuencia")), 0), "@ref", If(Tabla.Columns.Contains("idkardex_referencia"), Id(r("idkardex_referencia")), 0))
+                l.Ejecutar("UPDATE detalle_kardex SET idkardex_referencia = @ref WHERE idkardex = @k AND codigo_producto = @p", "@k", Id(r("idkardex")),
+                           "@p", CStr(r("codigo_producto")), "@ref", Id(r("idguia")))
             Next
             l.Confirmar()
         End Using

@@ -188,4 +188,40 @@ Public Class PantallasConsignacionTests
         End Try
     End Sub
 
+    ''' <summary>A saved consignment opened from Partes de Salida (36, its menu row): Generar Guías makes its 005 guide, whose series-number its line
+    ''' shows as N° Guía, and leaves the warehouse's balance as it was; Generar Guías again makes none; its row clicked in 36 lists that guide under Guías.</summary>
+    <Fact>
+    Public Sub Generar_guias_de_la_consignacion_y_partes_de_salida_la_lista()
+        Dim consignacion = Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
+            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100001",
+            .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 3, .Precio_Unitario = 15, .Importe_subtotal = 38.14D, .Importe_impuesto = 6.86D, .Importe_total = 45}}})
+        Dim guia = 0
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim partes As consignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "consignaciones"))
+                Terminado(Ctl(partes, "BackgroundWorker1"))
+                Dim lista = DirectCast(Ctl(partes, "gcConsignaciones").DataSource, DataTable)
+                Ctl(partes, "gvConsignaciones").FocusedRowHandle = lista.Rows.IndexOf(lista.Select("idkardex = " & consignacion)(0))
+                partes.Editar()
+                Using consignada = Application.OpenForms.OfType(Of ConsignacionEdit).Last()
+                    Dim saldo = Function() CDec(Ejecutar("SELECT saldo FROM almacen_saldo WHERE idalmacen = 1 AND codigo_producto = '6000100001'")), antes = saldo()
+                    Confirmando(Sub() Ctl(consignada, "btnGeneraGuias").PerformClick())
+                    Confirmando(Sub() Ctl(consignada, "btnGeneraGuias").PerformClick())   ' again: every line has its guide, none more is made
+                    Assert.Equal(antes, saldo())   ' the goods left with the consignment: the guide takes none out again
+                    guia = CInt(Ejecutar("SELECT COALESCE(MAX(idkardex), 0) FROM kardex WHERE idkardex_consignacion = @k AND codigo_documento = '005'", "@k", consignacion))
+                    Assert.Equal(CStr(Ejecutar("SELECT numero_serie || '-' || numero_documento FROM kardex WHERE idkardex = @g", "@g", guia)),
+                                 CStr(DirectCast(Ctl(consignada, "gcPrincipal").DataSource, DataTable).Rows(0)("guia_remision")))
+                End Using
+                partes.detalles()
+                Terminado(Ctl(partes, "BackgroundWorker2"))
+                Assert.Equal({guia}, DirectCast(Ctl(partes, "gcGuias").DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idkardex"))).ToArray())
+            End Using
+        Finally
+            Kardex_BL.Anula(guia, 0)
+            Kardex_BL.Anula(consignacion, 0)
+        End Try
+    End Sub
+
 End Class
