@@ -58,21 +58,15 @@ Public Class PantallasConsignacionTests
     ''' out again; the invoice annulled in Reg. Doc. Ventas (51), the 3 are offered again and the stock is as it was.</summary>
     <Fact>
     Public Sub Liquidacion_factura_la_consignacion_y_la_salda()
-        Dim consignacion = Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
-            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100001",
-            .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 3, .Precio_Unitario = 15, .Importe_subtotal = 38.14D, .Importe_impuesto = 6.86D, .Importe_total = 45}}})
+        Dim consignacion = ConsignacionDeTresCajas()
         Dim stock = Kardex_BL.buscarStock("6000100001", 1)
         Dim pendiente = Function() CDec(Kardex_BL.traerDetallePorCliente(15, "f.idkardex = " & consignacion).Rows(0)("cantidad"))
         Try
             Using principal As New Principal
                 principal.Show()
-                Dim liquidacion As LiquidiacionConsignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "LiquidiacionConsignaciones"))
-                Ctl(liquidacion, "deFechaFin").EditValue = Today.AddDays(1)   ' Al: tomorrow, as the issue's user gave it
-                Ctl(liquidacion, "cboClientes").Codigo = "15"
-                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
-                Dim vista = Ctl(liquidacion, "gvLiquidacion"), celdas = CType(Ctl(liquidacion, "gcLiquidacion"), Control).Controls.OfType(Of DataGridView)().Single()
+                Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
                 vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
-                Marcar(celdas.Rows(vista.FocusedRowHandle).Cells(vista.VisibleColumns.IndexOf(vista.Columns("ok"))))
+                MarcarEnfocada(liquidacion)
                 vista.SetFocusedRowCellValue("por_facturar", 2D)
                 Ctl(liquidacion, "btnFactura").PerformClick()
                 Confirmando(AddressOf Application.OpenForms.OfType(Of Tran_Documento_Venta_Edit).Last().Grabar)
@@ -102,11 +96,7 @@ Public Class PantallasConsignacionTests
         Try
             Using principal As New Principal
                 principal.Show()
-                Dim liquidacion As LiquidiacionConsignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "LiquidiacionConsignaciones"))
-                Ctl(liquidacion, "deFechaFin").EditValue = Today.AddDays(1)
-                Ctl(liquidacion, "cboClientes").Codigo = "15"
-                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
-                Dim vista = Ctl(liquidacion, "gvLiquidacion"), celdas = CType(Ctl(liquidacion, "gcLiquidacion"), Control).Controls.OfType(Of DataGridView)().Single()
+                Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
                 Dim fila = Function(producto As String) Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion AndAlso
                                                                                                         CStr(vista.GetRowCellValue(i, "codigo_producto")) = producto)
                 ' Ver Documento reopens the consignment.
@@ -118,7 +108,7 @@ Public Class PantallasConsignacionTests
                 Assert.Equal({10D, 0D}, {CDec(vista.GetRowCellValue(fila("2000100001"), "porc_descuento")), CDec(vista.GetRowCellValue(fila("2000100001"), "importe_total"))})
                 For Each facturar In {("3000100001", 5D), ("1000100002", 2D), ("2000100001", 1D)}
                     vista.FocusedRowHandle = fila(facturar.Item1)
-                    Marcar(celdas.Rows(vista.FocusedRowHandle).Cells(vista.VisibleColumns.IndexOf(vista.Columns("ok"))))
+                    MarcarEnfocada(liquidacion)
                     vista.SetFocusedRowCellValue("por_facturar", facturar.Item2)
                 Next
                 Assert.Equal(126D, CDec(vista.GetRowCellValue(fila("2000100001"), "importe_total")))
@@ -138,22 +128,15 @@ Public Class PantallasConsignacionTests
     ''' Venta and no guide; the invoice annulled in Reg. Doc. Ventas (51), it is gone from Documentos de Venta.</summary>
     <Fact>
     Public Sub Partes_de_salida_muestra_la_devolucion_y_la_factura_de_la_consignacion()
-        Dim consignacion = Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
-            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100001",
-            .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 3, .Precio_Unitario = 15, .Importe_subtotal = 38.14D, .Importe_impuesto = 6.86D, .Importe_total = 45}}})
+        Dim consignacion = ConsignacionDeTresCajas()
         Dim devolucion = 0
-        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
         Try
             Using principal As New Principal
                 principal.Show()
-                Dim liquidacion As LiquidiacionConsignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "LiquidiacionConsignaciones"))
-                Ctl(liquidacion, "deFechaFin").EditValue = Today.AddDays(1)
-                Ctl(liquidacion, "cboClientes").Codigo = "15"
-                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
-                Dim vista = Ctl(liquidacion, "gvLiquidacion"), celdas = CType(Ctl(liquidacion, "gcLiquidacion"), Control).Controls.OfType(Of DataGridView)().Single()
+                Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
                 Dim Fila = Sub() vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
                 Fila()
-                Marcar(celdas.Rows(vista.FocusedRowHandle).Cells(vista.VisibleColumns.IndexOf(vista.Columns("ok"))))
+                MarcarEnfocada(liquidacion)
                 vista.SetFocusedRowCellValue("por_facturar", 2D)
                 Ctl(liquidacion, "btnFactura").PerformClick()
                 Confirmando(AddressOf Application.OpenForms.OfType(Of Tran_Documento_Venta_Edit).Last().Grabar)
@@ -165,22 +148,15 @@ Public Class PantallasConsignacionTests
                 devolucion = CInt(Ejecutar("SELECT MAX(idkardex) FROM kardex WHERE codigo_documento = '007' AND idpersona = 15 AND flag_consignacion = 'S'"))
                 Dim factura = CInt(Ejecutar("SELECT MAX(idtransaccion) FROM detalle_documento WHERE idkardex = @k", "@k", consignacion))
 
-                Dim partes As consignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "consignaciones"))
-                Terminado(Ctl(partes, "BackgroundWorker1"))
-                Dim lista = DirectCast(Ctl(partes, "gcConsignaciones").DataSource, DataTable)
-                Dim Grilla = Function(nombre As String, campo As String) DirectCast(Ctl(partes, nombre).DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(campo))).ToArray()
-                Dim antes = Errores()
-                Ctl(partes, "gvConsignaciones").FocusedRowHandle = lista.Rows.IndexOf(lista.Select("idkardex = " & consignacion)(0))
-                partes.detalles()
-                Terminado(Ctl(partes, "BackgroundWorker2"))
+                Dim partes = PartesDeSalidaEn(principal, consignacion), antes = Errores()
+                Clic(partes)
                 Assert.Empty(Errores().Except(antes))
-                Assert.Equal({devolucion}, Grilla("gcDevoluciones", "idkardex"))
-                Assert.Equal({factura}, Grilla("gcVentas", "idtransaccion"))
-                Assert.Empty(Grilla("gcGuias", "idkardex"))
+                Assert.Equal({devolucion}, Ids(partes, "gcDevoluciones", "idkardex"))
+                Assert.Equal({factura}, Ids(partes, "gcVentas", "idtransaccion"))
+                Assert.Empty(Ids(partes, "gcGuias", "idkardex"))
                 PantallasFinanzasTests.AnularEnRegDocVentas(factura)
-                partes.detalles()
-                Terminado(Ctl(partes, "BackgroundWorker2"))
-                Assert.Empty(Grilla("gcVentas", "idtransaccion"))
+                Clic(partes)
+                Assert.Empty(Ids(partes, "gcVentas", "idtransaccion"))
             End Using
         Finally
             Kardex_BL.Anula(devolucion, 0)
@@ -192,18 +168,12 @@ Public Class PantallasConsignacionTests
     ''' shows as N° Guía, and leaves the warehouse's balance as it was; Generar Guías again makes none; its row clicked in 36 lists that guide under Guías.</summary>
     <Fact>
     Public Sub Generar_guias_de_la_consignacion_y_partes_de_salida_la_lista()
-        Dim consignacion = Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
-            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100001",
-            .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 3, .Precio_Unitario = 15, .Importe_subtotal = 38.14D, .Importe_impuesto = 6.86D, .Importe_total = 45}}})
+        Dim consignacion = ConsignacionDeTresCajas()
         Dim guia = 0
-        General.TB_Estados = Estado_BL.Listar_Todos()
         Try
             Using principal As New Principal
                 principal.Show()
-                Dim partes As consignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "consignaciones"))
-                Terminado(Ctl(partes, "BackgroundWorker1"))
-                Dim lista = DirectCast(Ctl(partes, "gcConsignaciones").DataSource, DataTable)
-                Ctl(partes, "gvConsignaciones").FocusedRowHandle = lista.Rows.IndexOf(lista.Select("idkardex = " & consignacion)(0))
+                Dim partes = PartesDeSalidaEn(principal, consignacion)
                 partes.Editar()
                 Using consignada = Application.OpenForms.OfType(Of ConsignacionEdit).Last()
                     Dim saldo = Function() CDec(Ejecutar("SELECT saldo FROM almacen_saldo WHERE idalmacen = 1 AND codigo_producto = '6000100001'")), antes = saldo()
@@ -214,14 +184,56 @@ Public Class PantallasConsignacionTests
                     Assert.Equal(CStr(Ejecutar("SELECT numero_serie || '-' || numero_documento FROM kardex WHERE idkardex = @g", "@g", guia)),
                                  CStr(DirectCast(Ctl(consignada, "gcPrincipal").DataSource, DataTable).Rows(0)("guia_remision")))
                 End Using
-                partes.detalles()
-                Terminado(Ctl(partes, "BackgroundWorker2"))
-                Assert.Equal({guia}, DirectCast(Ctl(partes, "gcGuias").DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("idkardex"))).ToArray())
+                Clic(partes)
+                Assert.Equal({guia}, Ids(partes, "gcGuias", "idkardex"))
             End Using
         Finally
             Kardex_BL.Anula(guia, 0)
             Kardex_BL.Anula(consignacion, 0)
         End Try
     End Sub
+
+    ''' <summary>A consignment to customer 15 of 3 CAJA (6000100001) at 15.00, as 36 saves it.</summary>
+    Private Shared Function ConsignacionDeTresCajas() As Integer
+        Return Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
+            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100001",
+            .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 3, .Precio_Unitario = 15, .Importe_subtotal = 38.14D, .Importe_impuesto = 6.86D, .Importe_total = 45}}})
+    End Function
+
+    ''' <summary>Liquidación de Consignaciones (25, its menu row) with customer 15's consignments listed.</summary>
+    Private Shared Function LiquidacionDelCliente(principal As Principal) As LiquidiacionConsignaciones
+        Dim liquidacion As LiquidiacionConsignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "LiquidiacionConsignaciones"))
+        Ctl(liquidacion, "deFechaFin").EditValue = Today.AddDays(1)   ' Al: tomorrow, as the issue's user gave it
+        Ctl(liquidacion, "cboClientes").Codigo = "15"
+        Terminado(Ctl(liquidacion, "BackgroundWorker1"))
+        Return liquidacion
+    End Function
+
+    ''' <summary>Ticks the focused line of 25 as a click on its check box does.</summary>
+    Private Shared Sub MarcarEnfocada(liquidacion As LiquidiacionConsignaciones)
+        Dim vista = Ctl(liquidacion, "gvLiquidacion"), celdas = CType(Ctl(liquidacion, "gcLiquidacion"), Control).Controls.OfType(Of DataGridView)().Single()
+        Marcar(celdas.Rows(vista.FocusedRowHandle).Cells(vista.VisibleColumns.IndexOf(vista.Columns("ok"))))
+    End Sub
+
+    ''' <summary>Partes de Salida (36, its menu row) with the consignment's row focused.</summary>
+    Private Shared Function PartesDeSalidaEn(principal As Principal, consignacion As Integer) As consignaciones
+        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
+        Dim partes As consignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "consignaciones"))
+        Terminado(Ctl(partes, "BackgroundWorker1"))
+        Dim lista = DirectCast(Ctl(partes, "gcConsignaciones").DataSource, DataTable)
+        Ctl(partes, "gvConsignaciones").FocusedRowHandle = lista.Rows.IndexOf(lista.Select("idkardex = " & consignacion)(0))
+        Return partes
+    End Function
+
+    ''' <summary>A click on 36's focused row: its three grids under the list (detalles) loaded.</summary>
+    Private Shared Sub Clic(partes As consignaciones)
+        partes.detalles()
+        Terminado(Ctl(partes, "BackgroundWorker2"))
+    End Sub
+
+    ''' <summary>The ids (campo) one of 36's grids under the list shows.</summary>
+    Private Shared Function Ids(partes As consignaciones, grilla As String, campo As String) As Integer()
+        Return DirectCast(Ctl(partes, grilla).DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(campo))).ToArray()
+    End Function
 
 End Class
