@@ -307,11 +307,12 @@ Public Class Producto_BL
                 l.Ejecutar("INSERT INTO lista_precio_detalle (idlista, idprecio, codigo_producto, precio, porc_descuento) SELECT @Idlista, @Idprecio, @c, @Precio, @Descuento " &
                            "WHERE NOT EXISTS (SELECT 1 FROM lista_precio_detalle WHERE idlista = @Idlista AND idprecio = @Idprecio AND codigo_producto = @c)", Datos.DeBE(x, c, BE.Codigo_Producto))
             Next
-            ' every row of a list carries the list's public price (its PRECIO PUBLICO row's), and the product's price (the sale finders') is that of the branch's list
+            ' every row of a list carries the list's public price (its PRECIO PUBLICO row's), and the product's price (the sale finders') is that of the branch's list;
+            ' without that row (taken out of the grid) they are 0, as for a product made without one
             l.Ejecutar("UPDATE lista_precio_detalle SET precio_publico = COALESCE((SELECT p.precio FROM lista_precio_detalle p WHERE p.idlista = lista_precio_detalle.idlista " &
-                       "AND p.idprecio = 1 AND p.codigo_producto = @c), precio_publico) WHERE codigo_producto = @c", c, BE.Codigo_Producto)
+                       "AND p.idprecio = 1 AND p.codigo_producto = @c), 0) WHERE codigo_producto = @c", c, BE.Codigo_Producto)
             l.Ejecutar("UPDATE producto SET precio = COALESCE((SELECT d.precio_publico FROM lista_precio_detalle d JOIN m_sucursales s ON s.idlista = d.idlista AND s.idsucursal = @suc " &
-                       "WHERE d.codigo_producto = @c AND d.idprecio = 1), precio) WHERE codigo_producto = @c", c, BE.Codigo_Producto, "@suc", Datos.IdSucursal())
+                       "WHERE d.codigo_producto = @c AND d.idprecio = 1), 0) WHERE codigo_producto = @c", c, BE.Codigo_Producto, "@suc", Datos.IdSucursal())
         End If
         If BE.Caracteristicas IsNot Nothing Then
             l.Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", c, BE.Codigo_Producto)

@@ -129,7 +129,8 @@ Public Class PantallasProductoTests
     End Sub
 
     ''' <summary>Productos (432): a price row deleted from the prices grid is gone from the product's lists once saved (it stayed, and came back
-    ''' on reopening); the row kept is updated in place, keeping its offer.</summary>
+    ''' on reopening); the row kept is updated in place, keeping its offer. A PRECIO PUBLICO row deleted is no longer the list's public price nor
+    ''' the product's price that the sale finders (93, 51) show (both kept it).</summary>
     <Fact>
     Public Sub ManProductoEditBorraElPrecioQuitadoDeLaGrilla()
         Dim cod = "PQ" & (Now.Ticks Mod 100000000).ToString
@@ -137,18 +138,19 @@ Public Class PantallasProductoTests
             TelviZo.BusinessLogic.Producto_BL.Nuevo(New Producto_BE With {.Codigo_Producto = cod, .Producto = "POLO FINA", .Producto2 = "", .Codigo_UniMed = "01", .Codigo_Categoria = "1",
                 .Codigo_Linea = "2", .Codigo_SubLinea = "1", .Tipo_Producto = 1, .ListaPrecios = New List(Of Producto_BE.ListaPreciosBE)({
                 New Producto_BE.ListaPreciosBE With {.Idlista = 1, .Idprecio = 1, .Precio = 34.9D}, New Producto_BE.ListaPreciosBE With {.Idlista = 1, .Idprecio = 2, .Precio = 27.5D}})})
-            Ejecutar("UPDATE lista_precio_detalle SET precio_oferta = 29.9 WHERE codigo_producto = @c AND idprecio = 1", "@c", cod)
+            Ejecutar("UPDATE lista_precio_detalle SET precio_oferta = 24.9 WHERE codigo_producto = @c AND idprecio = 2", "@c", cod)
             Using pantalla As New Man_Producto_Edit
                 pantalla.Id_Registro = cod
                 pantalla.Show()
                 Ctl(pantalla, "XtratabControl1").SelectedTabPage = Ctl(pantalla, "tabPrecios")
                 Dim vista = Ctl(pantalla, "gvPrecios")
-                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idprecio")) = 2)
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idprecio")) = 1)
                 Ctl(pantalla, "btnEliminar").PerformClick()
                 Ctl(pantalla, "btnGrabar").PerformClick()
                 Assert.Equal("1", pantalla.Tag)
             End Using
-            Assert.Equal("1 34.9000 29.9000", Ejecutar("SELECT string_agg(idprecio || ' ' || precio || ' ' || precio_oferta, ',') FROM lista_precio_detalle WHERE codigo_producto = @c", "@c", cod))
+            Assert.Equal("2 27.5000 24.9000 0.0000 0.0000", Ejecutar("SELECT string_agg(d.idprecio || ' ' || d.precio || ' ' || d.precio_oferta || ' ' || d.precio_publico || ' ' || b.precio, ',') " &
+                         "FROM lista_precio_detalle d JOIN busqueda_producto_venta b ON b.codigo_producto = d.codigo_producto WHERE d.codigo_producto = @c", "@c", cod))
         Finally
             Ejecutar("DELETE FROM torberio_queue.dbo.QUEUE_MQ WHERE queue LIKE 'productos_up%' AND txt LIKE @t", "@t", "%""Codigo_Producto"":""" & cod & """%")
             Ejecutar("DELETE FROM lista_precio_detalle WHERE codigo_producto = @c", "@c", cod)
