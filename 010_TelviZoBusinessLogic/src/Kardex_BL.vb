@@ -9,7 +9,7 @@ Public Class Kardex_BL
     Friend Const Cabecera As String = "SELECT a.idkardex, a.idempresa, a.idalmacen, al.almacen, a.codigo_documento, a.numero_serie, a.numero_documento, " &
         "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha, a.fecha_traslado, a.idmovimiento, " &
         "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, COALESCE(NULLIF(a.nombre, ''), (SELECT pp.persona FROM persona pp WHERE pp.idpersona = a.idpersona)) AS persona, a.codigo_moneda, (SELECT mo.abreviado FROM moneda mo WHERE mo.codigo_moneda = a.codigo_moneda) AS mon, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
-        "a.idkardex_referencia, a.idkardex_origen, COALESCE(a.idkardex_destino, 0) AS idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, a.iddistribucion, " &
+        "a.idkardex_referencia, COALESCE(a.idkardex_origen, 0) AS idkardex_origen, COALESCE(a.idkardex_destino, 0) AS idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, a.iddistribucion, " &
         "a.idvendedor, a.codigo_forpag, a.flag_precio_imponible, a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, " &
         "(SELECT dr.documento FROM documento dr WHERE dr.codigo_documento = a.codigo_documento_factura) AS documento_referencia, a.flag_recepcionado, a.obs_recepcionado, " &
         "a.flag_consignacion, a.flag_impreso, a.folio, a.glosa, a.codigo_estado, e.estado, a.idvoucher, a.usuario_creador, a.idauditoria, " &
@@ -264,6 +264,10 @@ Public Class Kardex_BL
             Dim aud = l.Auditar(Id(IdAuditoria), "ANULACION", CStr(If(Documento, "")))
             Saldos(l, Id(IdKardex), -1)
             Dim n = l.Ejecutar("UPDATE kardex SET codigo_estado = '05', idauditoria = @aud WHERE idkardex = @k AND codigo_estado <> '05'", "@k", Id(IdKardex), "@aud", aud)
+            ' A consignment's return (25) gives its consigned lines back what it returned, which no longer list it.
+            l.Ejecutar("UPDATE detalle_kardex SET cantidad_devuelta = cantidad_devuelta - m.cantidad FROM (SELECT idkardex, codigo_producto, SUM(cantidad) AS cantidad FROM detalle_kardex_movimiento " &
+                       "WHERE idkardex_referencia = @k GROUP BY idkardex, codigo_producto) m WHERE detalle_kardex.idkardex = m.idkardex AND detalle_kardex.codigo_producto = m.codigo_producto", "@k", Id(IdKardex))
+            l.Ejecutar("DELETE FROM detalle_kardex_movimiento WHERE idkardex_referencia = @k", "@k", Id(IdKardex))
             l.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", Id(IdKardex))
             l.Confirmar()
             Return n > 0

@@ -381,4 +381,36 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
+    ''' <summary>Mov. Internos (199, its menu row): Anular of a parte of its own, an entry and an exit, answered Sí, annuls it with no Error and
+    ''' reverses its stock.</summary>
+    <Fact>
+    Public Sub MovInternosAnulaUnParteDeEntradaYUnoDeSalida()
+        For Each movimiento In {5, 6}
+            Dim stock = Kardex_BL.buscarStock("6000100002", 1), antes = Errores()
+            Dim parte = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = If(movimiento = 5, "007", "008"), .IdMovimiento = movimiento, .Codigo_Moneda = "01",
+                .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now, .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100002", .Codigo_UniMed = "01", .Partida = "", .Cantidad = 2}})},
+                Nothing, Nothing, Nothing, Nothing)
+            AnularEnMovInternos(parte)
+            Assert.Empty(Errores().Except(antes))
+            Assert.Equal({"05", CStr(stock)}, {CStr(Ejecutar("SELECT codigo_estado FROM kardex WHERE idkardex = @k", "@k", parte)), CStr(Kardex_BL.buscarStock("6000100002", 1))})
+        Next
+    End Sub
+
+    ''' <summary>Mov. Internos' list (its menu row) on ALMACEN PRINCIPAL: Anular [F3] of the parte's row, answered Sí.</summary>
+    Friend Shared Sub AnularEnMovInternos(id As Integer)
+        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
+        Using principal As New Principal
+            principal.Show()
+            Dim lista As ParteMovInternos = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "ParteMovInternos"))
+            Terminado(Ctl(lista, "BackgroundWorker1"))
+            Ctl(lista, "cbAlmacen").EditValue = 1
+            Ctl(lista, "btnBuscar").PerformClick()
+            Terminado(Ctl(lista, "BackgroundWorker1"))
+            Dim tb = DirectCast(Ctl(lista, "GridControl2").DataSource, DataTable)
+            Ctl(lista, "GridView1").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idkardex = " & id)(0))
+            Confirmando(Sub() Ctl(lista, "btnAnular").PerformClick())
+            Terminado(Ctl(lista, "BackgroundWorker1"))
+        End Using
+    End Sub
+
 End Class

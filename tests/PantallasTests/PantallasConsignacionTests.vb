@@ -164,6 +164,37 @@ Public Class PantallasConsignacionTests
         End Try
     End Sub
 
+    ''' <summary>A return of 2 of a consignment's 3 made with Genera Devolución in Liquidación de Consignaciones (25), annulled in Mov. Internos (199):
+    ''' 25 offers the 3 again, Partes de Salida (36) lists no return under the consignment and the 2 are out of stock again.</summary>
+    <Fact>
+    Public Sub Devolucion_de_la_liquidacion_anulada_vuelve_a_ofrecer_sus_unidades()
+        Dim consignacion = ConsignacionDeTresCajas()
+        Dim stock = Kardex_BL.buscarStock("6000100001", 1)
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
+                Dim Fila = Sub() vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
+                Fila()
+                MarcarEnfocada(liquidacion)
+                vista.SetFocusedRowCellValue("por_devolver", 2D)
+                Confirmando(Sub() Ctl(liquidacion, "btnDevolucion").PerformClick())
+                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
+                PantallasComprasInventarioTests.AnularEnMovInternos(CInt(Ejecutar("SELECT MAX(idkardex) FROM kardex WHERE codigo_documento = '007' AND idpersona = 15 AND flag_consignacion = 'S'")))
+                liquidacion.actualizar()
+                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
+                Fila()
+                Assert.Equal(3D, CDec(vista.GetFocusedRowCellValue("cantidad")))
+                Dim partes = PartesDeSalidaEn(principal, consignacion)
+                Clic(partes)
+                Assert.Empty(Ids(partes, "gcDevoluciones", "idkardex"))
+            End Using
+            Assert.Equal(stock, Kardex_BL.buscarStock("6000100001", 1))
+        Finally
+            Kardex_BL.Anula(consignacion, 0)
+        End Try
+    End Sub
+
     ''' <summary>A saved consignment opened from Partes de Salida (36, its menu row): Generar Guías makes its 005 guide, whose series-number its line
     ''' shows as N° Guía, and leaves the warehouse's balance as it was; Generar Guías again makes none; its row clicked in 36 lists that guide under Guías.</summary>
     <Fact>
