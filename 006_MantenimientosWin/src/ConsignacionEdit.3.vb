@@ -235,15 +235,11 @@ Partial Public Class ConsignacionEdit
                 ' secuencia.
                 Filas = TB.Select("secuencia='" & gvPrincipal.GetFocusedRowCellValue("secuencia") & "'")
                 For Each Fila In Filas
-                    ' Precedence for the code, description and type is product, then account, then
-                    ' partida, then concept.
-                    Fila("codigo") = IIf(frm.BE.Codigo_Producto <> "", frm.BE.Codigo_Producto, IIf(frm.BE.Cuenta <> "", frm.BE.Cuenta, IIf(frm.BE.Partida <> "", frm.BE.Partida, frm.BE.Codigo_Concepto)))
-                    Fila("descripcion") = IIf(frm.BE.Codigo_Producto <> "", frm.BE.Producto, IIf(frm.BE.Cuenta <> "", frm.BE.Cuenta_Nombre, IIf(frm.BE.Partida <> "", frm.BE.Partida_Nombre, frm.BE.Concepto_Nombre)))
-                    Fila("tipo") = IIf(frm.BE.Codigo_Producto <> "", "PRODUCTO", IIf(frm.BE.Cuenta <> "", "CUENTA", IIf(frm.BE.Partida <> "", "PARTIDA", "CONCEPTO")))
+                    ' Precedence for the description (producto, as a new line has it) is product, then
+                    ' account, then partida, then concept.
+                    Fila("producto") = IIf(frm.BE.Codigo_Producto <> "", frm.BE.Producto, IIf(frm.BE.Cuenta <> "", frm.BE.Cuenta_Nombre, IIf(frm.BE.Partida <> "", frm.BE.Partida_Nombre, frm.BE.Concepto_Nombre)))
 
-                    Fila("cuenta") = frm.BE.Cuenta
                     Fila("partida") = frm.BE.Partida
-                    Fila("codigo_concepto") = frm.BE.Codigo_Concepto
                     Fila("codigo_producto") = frm.BE.Codigo_Producto
                     Fila("cantidad") = frm.BE.Cantidad
                     Fila("precio_unitario") = frm.BE.Precio_Unitario

@@ -260,6 +260,9 @@ Public Class Kardex_BL
 
     ''' <summary>Annuls the document (state 05) and the documents made from it (its opposite entry).</summary>
     Public Shared Function Anula(ByVal IdKardex As Object, ByVal IdAuditoria As Object, ByVal Documento As Object, ByVal IdAlmacen As Object, ByVal IdVoucher As Object) As Boolean
+        ' A consignment part of which is invoiced or returned is kept: its sold and returned units left or came back with their own documents.
+        If Id(Datos.Escalar("SELECT COUNT(*) FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idkardex = @k AND k.flag_consignacion = 'S' " &
+                            "AND k.tipo_movimiento = 'S' AND d.cantidad_facturada + d.cantidad_devuelta > 0", "@k", Id(IdKardex))) > 0 Then Return False
         Using l As New Datos.Lote()
             Dim aud = l.Auditar(Id(IdAuditoria), "ANULACION", CStr(If(Documento, "")))
             Saldos(l, Id(IdKardex), -1)

@@ -118,6 +118,7 @@ Public Class PantallasConsignacionTests
             Dim factura = Ejecutar("SELECT MAX(idtransaccion) FROM detalle_documento WHERE idkardex = @k", "@k", consignacion)
             Assert.Equal("355.18 126.00", CStr(Ejecutar("SELECT c.importe_total || ' ' || d.importe_subtotal FROM cabecera_documento c JOIN detalle_documento d ON d.idtransaccion = c.idtransaccion " &
                                                         "WHERE c.idtransaccion = @t AND d.codigo_producto = '2000100001'", "@t", factura)))
+            PantallasFinanzasTests.AnularEnRegDocVentas(CInt(factura))   ' an invoiced consignment is not annulled
         Finally
             Kardex_BL.Anula(consignacion, 0)
         End Try
@@ -224,11 +225,69 @@ Public Class PantallasConsignacionTests
         End Try
     End Sub
 
+    ''' <summary>A saved consignment of 3 CAJA opened from Partes de Salida (36): its line edited ([F2]) to 2 JEAN CLASICO NEGRO 32 (1000100002) at 59.00
+    ''' and Grabar save it as edited; the 3 CAJA are back in stock and the 2 JEAN out.</summary>
+    <Fact>
+    Public Sub Partes_de_salida_edita_la_linea_de_la_consignacion()
+        Dim consignacion = ConsignacionDeTresCajas()
+        Dim stock = Function() {Kardex_BL.buscarStock("6000100001", 1), Kardex_BL.buscarStock("1000100002", 1)}, antes = stock()
+        Dim responder As EventHandler = Sub(s, e)
+                                            For Each f In Application.OpenForms.OfType(Of Tran_Documento_Venta_No_Registrado).Where(Function(x) x.Visible).ToList()
+                                                Ctl(f, "busGeneral").Codigo = "1000100002"
+                                                Ctl(f, "txtPU").EditValue = 59D
+                                                Ctl(f, "txtCantidad").EditValue = 2D
+                                                Ctl(f, "btnGrabar").PerformClick()
+                                            Next
+                                        End Sub
+        Try
+            Using principal As New Principal, t As New Timer With {.Interval = 200}
+                principal.Show()
+                PartesDeSalidaEn(principal, consignacion).Editar()
+                Using consignada = Application.OpenForms.OfType(Of ConsignacionEdit).Last()
+                    AddHandler t.Tick, responder
+                    t.Start()
+                    Ctl(consignada, "btnEditar").PerformClick()
+                    t.Stop()
+                    Confirmando(Sub() Ctl(consignada, "btnGrabar").PerformClick())
+                End Using
+            End Using
+            Assert.Equal("1000100002 2 59", CStr(Ejecutar("SELECT codigo_producto || ' ' || CAST(cantidad AS int) || ' ' || CAST(precio_unitario AS int) FROM detalle_kardex WHERE idkardex = @k", "@k", consignacion)))
+            Assert.Equal({antes(0) + 3, antes(1) - 2}, stock())
+        Finally
+            Kardex_BL.Anula(consignacion, 0)
+        End Try
+    End Sub
+
+    ''' <summary>Partes de Salida (36): Anular (Sí) of a consignment of 3 CAJA, 2 of them invoiced in Liquidación de Consignaciones (25), gives no sold
+    ''' unit back: the stock and the warehouse's balance stay as they were.</summary>
+    <Fact>
+    Public Sub Partes_de_salida_anular_la_consignacion_facturada_no_devuelve_lo_vendido()
+        Dim consignacion = ConsignacionDeTresCajas(), factura = 0
+        Dim stock = Function() {Kardex_BL.buscarStock("6000100001", 1), CDec(Ejecutar("SELECT saldo FROM almacen_saldo WHERE idalmacen = 1 AND codigo_producto = '6000100001'"))}, antes = stock()
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
+                MarcarEnfocada(liquidacion)
+                vista.SetFocusedRowCellValue("por_facturar", 2D)
+                Ctl(liquidacion, "btnFactura").PerformClick()
+                Confirmando(AddressOf Application.OpenForms.OfType(Of Tran_Documento_Venta_Edit).Last().Grabar)
+                factura = CInt(Ejecutar("SELECT MAX(idtransaccion) FROM detalle_documento WHERE idkardex = @k", "@k", consignacion))
+                Confirmando(AddressOf PartesDeSalidaEn(principal, consignacion).Anular)
+            End Using
+            Assert.Equal(antes, stock())
+        Finally
+            If factura > 0 Then PantallasFinanzasTests.AnularEnRegDocVentas(factura)
+            Kardex_BL.Anula(consignacion, 0)
+        End Try
+    End Sub
+
     ''' <summary>A consignment to customer 15 of 3 CAJA (6000100001) at 15.00, as 36 saves it.</summary>
     Private Shared Function ConsignacionDeTresCajas() As Integer
         Return Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
-            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100001",
-            .Codigo_UniMed = "01", .Glosa_detalle = "", .Cantidad = 3, .Precio_Unitario = 15, .Importe_subtotal = 38.14D, .Importe_impuesto = 6.86D, .Importe_total = 45}}})
+            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Codigo_forpag = "001", .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100001",
+            .Codigo_UniMed = "01", .Glosa_detalle = "", .Partida = "", .Cantidad = 3, .Precio_Unitario = 15, .Importe_subtotal = 38.14D, .Importe_impuesto = 6.86D, .Importe_total = 45}}})
     End Function
 
     ''' <summary>Liquidación de Consignaciones (25, its menu row) with customer 15's consignments listed.</summary>
