@@ -108,7 +108,7 @@ Partial Public Class ConsignacionEdit
         Impuesto = (SubTotal - txtDescuentoGlobal.EditValue) * (cbIGV.EditValue / 100)
 
         If chIncluyeIGV.Checked Then
-            txtSubTotal.EditValue = SubTotal - txtDescuentoGlobal.EditValue - Impuesto - Inafecto
+            txtSubTotal.EditValue = SubTotal - txtDescuentoGlobal.EditValue - Inafecto
             txtTotal.EditValue = SubTotal + Impuesto
         Else
             txtSubTotal.EditValue = SubTotal - txtDescuentoGlobal.EditValue - Inafecto

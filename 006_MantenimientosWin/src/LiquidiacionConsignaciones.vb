@@ -364,11 +364,14 @@ Public Class LiquidiacionConsignaciones
         End If
 
         Dim rowsa() As DataRow = TBDet.Select("ok='" & True & "'")
+        ' The document's prices include IGV (N) unless every checked row's consignment has them without it (S); a row
+        ' without IGV on a document with it is priced with it, so each line comes to its consignment's amount.
+        If rowsa.Length > 0 And TBDet.Select("ok='" & True & "' and flag_precio_imponible='N'").Length = 0 Then flag_precio_imponible = "S"
+        Dim igv As Decimal = Parametro_BL.Obtener_Variable(Now.Year, Now.Month, "tasa_igv")
         For Each rowcab As DataRow In rowsa
             tran_row = tran_detalle.NewRow
-            ' The document takes the currency and the IGV basis (prices with IGV or not) of the last checked row.
+            ' The document takes the currency of the last checked row.
             codigo_moneda = rowcab("codigo_moneda")
-            flag_precio_imponible = rowcab("flag_precio_imponible")
             tran_row("idkardex") = rowcab("idkardex")
             tran_row("codigo_producto") = rowcab("codigo_producto")
             tran_row("producto") = rowcab("producto")
@@ -385,7 +388,7 @@ Public Class LiquidiacionConsignaciones
             Else
                 tran_row("cantidad") = rowcab("por_facturar")
             End If
-            tran_row("precio_unitario") = rowcab("precio_unitario")
+            tran_row("precio_unitario") = rowcab("precio_unitario") * IIf(rowcab("flag_precio_imponible") = flag_precio_imponible, 1, 1 + igv / 100)
             tran_row("codigo_unimed") = rowcab("codigo_unimed")
             tran_row("porc_descuento") = IIf(IsDBNull(rowcab("porc_descuento")), 0, rowcab("porc_descuento"))
             tran_row("importe_subtotal") = IIf(IsDBNull(rowcab("importe_subtotal")), 0, rowcab("importe_subtotal"))

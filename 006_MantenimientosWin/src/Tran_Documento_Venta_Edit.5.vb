@@ -13,7 +13,7 @@ Partial Public Class Tran_Documento_Venta_Edit
             If init = False And IIf(Flag_consignacion = Nothing, "N", Flag_consignacion) = "N" Then
                 Exit Sub
             Else
-                SubTotal = 0 : TotalPU = 0 : Impuesto = 0 : Descuento = 0 : Inafecto = 0 : Total = 0
+                SubTotal = 0 : TotalPU = 0 : Impuesto = 0 : Descuento = 0 : DescuentoItem = 0 : Inafecto = 0 : Total = 0
             End If
 
             For Each DR As DataRow In TB.Rows

@@ -361,19 +361,21 @@ Public Class Tran_Documento_Venta_No_Registrado
                 txtSubTotal.EditValue = txtCantidad.EditValue * (txtPU.EditValue - ((txtPorcDscto.EditValue / 100) * txtPU.EditValue))
                 txtDscto.EditValue = txtCantidad.EditValue * ((txtPorcDscto.EditValue / 100) * txtPU.EditValue)
         End Select
+        ' Panama's subtotal is before the discount; the others' already has it off.
+        Dim dscto As Decimal = IIf(CredencialSistema = eCredencial.Panama, Val(txtDscto.EditValue), 0)
         ' Exempt lines carry no tax.
         If chInafecto.EditValue = "S" Then
             txtImpuesto.EditValue = 0.0
-            txtTotal.EditValue = txtSubTotal.EditValue - Val(txtDscto.EditValue)
+            txtTotal.EditValue = txtSubTotal.EditValue - dscto
         Else
             ' When Incluye is "S" the tax is taken out of the subtotal: 118 at IGV 18 gives 118 -
             ' 100 = 18. Otherwise it is added on top: 100 gives 18.
             If _Incluye = "S" Then
                 txtImpuesto.EditValue = txtSubTotal.EditValue - (txtSubTotal.EditValue / (1 + (IGV / 100)))
-                txtTotal.EditValue = txtSubTotal.EditValue - Val(txtDscto.EditValue)
+                txtTotal.EditValue = txtSubTotal.EditValue - dscto
             Else
                 txtImpuesto.EditValue = (txtSubTotal.EditValue * (1 + (IGV / 100))) - txtSubTotal.EditValue
-                txtTotal.EditValue = (txtSubTotal.EditValue - Val(txtDscto.EditValue)) + txtImpuesto.EditValue
+                txtTotal.EditValue = (txtSubTotal.EditValue - dscto) + txtImpuesto.EditValue
             End If
         End If
 

@@ -326,4 +326,29 @@ Public Class PantallasConsignacionTests
         Return DirectCast(Ctl(partes, grilla).DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(campo))).ToArray()
     End Function
 
+    ''' <summary>Liquidación de Consignaciones (25): JEAN NEGRO of a consignment priced without IGV (S) at 120.00 with 10 % off and of one priced
+    ''' with it (N) at 118.00, both ticked, Genera Factura bills each at its consignment's amount: 127.44 + 118.00.</summary>
+    <Fact>
+    Public Sub Liquidacion_factura_cada_linea_en_la_base_de_su_consignacion()
+        Dim consignacion = Function(flag As String, precio As Decimal, descuento As Decimal, subtotal As Decimal, impuesto As Decimal) Kardex_BL.NuevaConsignacion(New Kardex_BE With {
+            .IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15,
+            .flag_precio_imponible = flag, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Codigo_UniMed = "01",
+            .Glosa_detalle = "", .Cantidad = 1, .Precio_Unitario = precio, .Porc_descuento = descuento, .Importe_subtotal = subtotal, .Importe_impuesto = impuesto, .Importe_total = subtotal + impuesto}}})
+        Dim ids = {consignacion("S", 120, 10, 108, 19.44D), consignacion("N", 118, 0, 100, 18)}
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
+                For Each k In ids
+                    vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = k)
+                    MarcarEnfocada(liquidacion)
+                Next
+                Ctl(liquidacion, "btnFactura").PerformClick()
+                Assert.Equal(245.44D, CDec(Ctl(Application.OpenForms.OfType(Of Tran_Documento_Venta_Edit).Last(), "txtTotal").EditValue))
+            End Using
+        Finally
+            For Each k In ids : Kardex_BL.Anula(k, 0) : Next
+        End Try
+    End Sub
+
 End Class

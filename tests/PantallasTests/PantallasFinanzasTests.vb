@@ -956,4 +956,30 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Reg. Doc. Ventas: a new invoice's footer Descuento is its lines' discounts after each line the line dialog adds: ZAPATILLA at
+    ''' 10 % (14.90), then AGUA without, still 14.90.</summary>
+    <Fact>
+    Public Sub VentaNuevaMuestraElDescuentoDeSusLineas()
+        Dim lineas As New Queue(Of (String, Decimal))({("2000100001", 10D), ("3000100001", 0D)})
+        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "001", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each d In Application.OpenForms.OfType(Of Tran_Documento_Venta_No_Registrado).Where(Function(x) x.Visible).ToList()
+                                       Dim linea = lineas.Dequeue()
+                                       Ctl(d, "busGeneral").Codigo = linea.Item1
+                                       Ctl(d, "txtCantidad").EditValue = 1D
+                                       Ctl(d, "txtPorcDscto").EditValue = linea.Item2
+                                       Ctl(d, "btnGrabar").PerformClick()
+                                   Next
+                               End Sub
+            F.Show()
+            Ctl(F, "busCliente").Codigo = "15"
+            Ctl(F, "cboMotivo").EditValue = "01"
+            Ctl(F, "chAfectaInventario").EditValue = "N"
+            t.Start()
+            Ctl(F, "btnAgregar").PerformClick()
+            Ctl(F, "btnAgregar").PerformClick()
+            Assert.Equal(14.9D, CDec(Ctl(F, "txtDescuento").EditValue))
+        End Using
+    End Sub
+
 End Class
