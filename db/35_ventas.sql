@@ -95,7 +95,7 @@ INSERT INTO mb_demo.forma_pago_venta (codigo_forma_pagoventa, forma_pagoventa, a
     ('003', 'MASTERCARD', 'MASTERCARD', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'S', '121202'), ('005', 'TARJETA DEBITO', 'VISA DEBITO', 'N', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'S', '121203'),
     ('004', 'NOTA DE CREDITO', 'NC', 'N', 'N', 'N', 'S', 'N', 'N', 'N', 'N', 'N', '122101'), ('006', 'CHEQUE', 'CHQ', 'N', 'N', 'N', 'N', 'N', 'N', 'S', 'N', 'N', '101102'),
     ('011', 'GIFT CARD', 'GC', 'N', 'N', 'N', 'N', 'S', 'N', 'N', 'N', 'N', '496101'), ('012', 'VALE DE CONSUMO', 'VC', 'N', 'N', 'N', 'N', 'N', 'S', 'N', 'N', 'N', '659101'),
-    ('017', 'CREDITO', 'CRE', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'S', 'N', '121101')
+    ('017', 'CREDITO', 'CRE', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'S', 'N', '121101'), ('019', 'MERCADO PAGO', 'MP', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', NULL)
 ON CONFLICT DO NOTHING;
 
 -- Cash registers: a bank account of the POS (codigo_banco + cuenta_banco), with its printer and series.

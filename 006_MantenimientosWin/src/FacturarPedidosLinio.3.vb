@@ -110,7 +110,7 @@ Partial Public Class FacturarPedidosLinio
 #End Region
 
     ''' <summary>
-    ''' Only the MERCADO_PAGO gateway, compared case-insensitively, produces a bank movement.
+    ''' Only the MERCADO_PAGO gateway, compared case-insensitively, produces a bank movement; any other empties BEmovimiento.
     ''' payment_gateway must not be Nothing, since ToString is called on it.
     ''' </summary>
     Sub movimientoDocumentoMasivo(ByVal BEx As Documento_Transaccion_BE, ByVal payment_gateway As String)
@@ -159,6 +159,8 @@ Partial Public Class FacturarPedidosLinio
             BEmovimientolinio.codigo_forma_pagoventa = "019"
             BEmovimientolinio.flag_predeterminado = "S"
             BEmovimiento.Add(BEmovimientolinio)
+        Else
+            BEmovimiento = New List(Of Documento_Transaccion_BE.MovimientoBE)
         End If
 
     End Sub
@@ -413,7 +415,7 @@ Partial Public Class FacturarPedidosLinio
             cbFormaPago.EditValue = gvPrincipal.GetFocusedRowCellValue("codigo_forpag")
             busAlmacen.EditValue = gvPrincipal.GetFocusedRowCellValue("idalmacen")
             If gvPrincipal.GetFocusedRowCellValue("idvendedor").ToString <> "" Then
-                cboVendedor.Codigo = 2154
+                cboVendedor.Codigo = gvPrincipal.GetFocusedRowCellValue("idvendedor").ToString
             End If
             busDocumento.Codigo = gvPrincipal.GetFocusedRowCellValue("codigo_documento_generar")
             ' Document "068" always gets reason "01".

@@ -398,7 +398,13 @@ Partial Public Class FacturarPedidosLinio
             If cont > 0 Then
                 AlertControl1.Show(Me, "Nuevo Doc. Venta", "Se grabo el Doc. Venta", "Ok", My.Resources.ok)
                 txtNumeroDocumentoAlmacen.EditValue = ""
-                actualizar()
+                ' The next document takes the guide's next number; the list comes back and the lines shown are those of the order it focuses (none when it is empty), as a click on it shows them.
+                buscaCorrelativo()
+                TBDet.Clear()
+                actualizaLabels()
+                actualizar_inicio()
+                actualizar_fin()
+                verDetalle()
             End If
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)

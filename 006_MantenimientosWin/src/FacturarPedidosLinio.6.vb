@@ -131,7 +131,7 @@ Partial Public Class FacturarPedidosLinio
 
     Public Sub movimientoDocumento(BEx As Documento_Transaccion_BE)
         ' ToUpper makes the gateway match case-insensitive. For any other gateway, BEmovimiento is
-        ' left as it was.
+        ' emptied, so that order saves no payment line.
         Dim sMarketplace = gvPrincipal.GetFocusedRowCellValue("payment_gateway").ToString().ToUpper()
         If sMarketplace = "MERCADO_PAGO" Then
             Dim BEmovimiento_ As New Documento_Transaccion_BE.MovimientoBE
@@ -177,6 +177,8 @@ Partial Public Class FacturarPedidosLinio
             BEmovimiento_.codigo_forma_pagoventa = "019"
             BEmovimiento_.flag_predeterminado = "S"
             BEmovimiento.Add(BEmovimiento_)
+        Else
+            BEmovimiento = New List(Of Documento_Transaccion_BE.MovimientoBE)
         End If
 
 

@@ -440,7 +440,7 @@ Partial Public Class GeneraDocMasivos
     End Sub
 
     Public Sub movimientoDocumento(ByVal BEx As Documento_Transaccion_BE)
-        ' The gateway name is compared in upper case, so any casing of "mercado_pago" matches.
+        ' The gateway name is compared in upper case, so any casing of "mercado_pago" matches. Any other gateway empties BEmovimiento, so that order saves no payment line.
         Dim MODOPAGO As String = gvPrincipal.GetFocusedRowCellValue("payment_gateway").ToString.ToUpper
         If MODOPAGO = "MERCADO_PAGO" Then
             Dim movBE As New Documento_Transaccion_BE.MovimientoBE
@@ -484,6 +484,8 @@ Partial Public Class GeneraDocMasivos
             movBE.flag_predeterminado = "S"
             BEmovimiento.Add(movBE)
 
+        Else
+            BEmovimiento = New List(Of Documento_Transaccion_BE.MovimientoBE)
         End If
 
     End Sub

@@ -37,6 +37,35 @@ Public Class PantallasComercialPedidosTests
         Return det
     End Function
 
+    ''' <summary>An approved web order of the customer in the web warehouse (91), of one unit of the product at 59, to be invoiced as the document
+    ''' given (Nothing: none), paid through the gateway given.</summary>
+    Private Shared Function PedidoWeb(persona As Integer, documento As String, producto As String, gateway As String) As Integer
+        Dim BE As New Pedidos_BE With {.IDPERSONA = persona, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2,
+            .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .CODIGO_DOCUMENTO_GENERAR = documento, .PAYMENT_GATEWAY = gateway, .IMPORTE_TOTAL = 59, .Detalles = New List(Of Pedidos_BE.DetalleBE)(
+            {New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = producto, .CANTIDAD = 1, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 59}})}
+        Dim BL As New Pedidos_BL
+        BL.nuevo(BE) : BL.envioAprobacion(BE.IDPEDIDO, "ADMIN") : BL.aprobarPedido(BE.IDPEDIDO, 0)
+        Return BE.IDPEDIDO
+    End Function
+
+    ''' <summary>Deletes the orders and the invoices made from them, with their guides and payments.</summary>
+    Private Shared Sub BorrarPedidos(ped As IEnumerable(Of Integer))
+        For Each p In ped
+            Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p))", "@p", p)
+            Ejecutar("DELETE FROM kardex WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", p)
+            Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", p)
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", p)
+            Ejecutar("DELETE FROM detalle_documento WHERE idpedido = @p", "@p", p)
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", p)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", p)
+        Next
+    End Sub
+
+    ''' <summary>The payments (form and amount) of the invoices of the order; DBNull for none.</summary>
+    Private Shared Function Pagos(idpedido As Integer) As Object
+        Return Ejecutar("SELECT string_agg(m.codigo_forma_pagoventa || ' ' || m.importe, ',') FROM movimiento_documento m JOIN detalle_documento d ON d.idtransaccion = m.idtransaccion WHERE d.idpedido = @p", "@p", idpedido)
+    End Function
+
     <Fact>
     Public Sub FacturarPedidosOfreceLoQueQuedaYElPedidoServidoSaleDeLaLista()
         Dim BE As New Pedidos_BE With {.IDPERSONA = 15, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2, .CODIGO_MONEDA = "01",
@@ -102,15 +131,8 @@ Public Class PantallasComercialPedidosTests
     ''' guide number was left empty: Debe indicar Nro Serie.).</summary>
     <Fact>
     Public Sub FacturarPedidosTrasGrabarFacturaElPedidoEnfocadoConSusLineasYSuGuia()
-        Dim BL As New Pedidos_BL
         ' Two web orders for a receipt, whose motive VENTA sells on a guide; b, the newer, is invoiced first.
-        Dim ped = {"1000100001", "1000100002"}.Select(Function(p)
-                                                          Dim BE As New Pedidos_BE With {.IDPERSONA = 1, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2,
-                                                              .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .CODIGO_DOCUMENTO_GENERAR = "002", .IMPORTE_TOTAL = 59, .Detalles = New List(Of Pedidos_BE.DetalleBE)(
-                                                              {New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = p, .CANTIDAD = 1, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 59}})}
-                                                          BL.nuevo(BE) : BL.envioAprobacion(BE.IDPEDIDO, "ADMIN") : BL.aprobarPedido(BE.IDPEDIDO, 0)
-                                                          Return BE.IDPEDIDO
-                                                      End Function).ToArray()
+        Dim ped = {PedidoWeb(1, "002", "1000100001", Nothing), PedidoWeb(1, "002", "1000100002", Nothing)}
         Try
             Using pantalla As New FacturarPedidos
                 pantalla.Show()
@@ -132,14 +154,7 @@ Public Class PantallasComercialPedidosTests
             Assert.Equal("1000100001 1 005", Ejecutar("SELECT d.codigo_producto || ' ' || CAST(d.cantidad AS int) || ' ' || k.codigo_documento FROM detalle_documento d " &
                                                       "JOIN kardex k ON k.idtransaccion = d.idtransaccion WHERE d.idpedido = @p", "@p", ped(0)))
         Finally
-            For Each p In ped
-                Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p))", "@p", p)
-                Ejecutar("DELETE FROM kardex WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", p)
-                Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", p)
-                Ejecutar("DELETE FROM detalle_documento WHERE idpedido = @p", "@p", p)
-                Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", p)
-                Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", p)
-            Next
+            BorrarPedidos(ped)
         End Try
     End Sub
 
@@ -147,30 +162,70 @@ Public Class PantallasComercialPedidosTests
     ''' the earlier order's 019 line, as if collected).</summary>
     <Fact>
     Public Sub FacturarPedidosNoDaAlPedidoDeOtraPasarelaElPagoDelAnterior()
-        Dim BL As New Pedidos_BL
-        Dim ped = {"mercado_pago", "visa_net"}.Select(Function(g)
-                                                          Dim BE As New Pedidos_BE With {.IDPERSONA = 15, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2,
-                                                              .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .PAYMENT_GATEWAY = g, .IMPORTE_TOTAL = 59, .Detalles = New List(Of Pedidos_BE.DetalleBE)(
-                                                              {New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 1, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 59}})}
-                                                          BL.nuevo(BE) : BL.envioAprobacion(BE.IDPEDIDO, "ADMIN") : BL.aprobarPedido(BE.IDPEDIDO, 0)
-                                                          Return BE.IDPEDIDO
-                                                      End Function).ToArray()
-        Dim pagos = "SELECT string_agg(m.codigo_forma_pagoventa || ' ' || m.importe, ',') FROM movimiento_documento m JOIN detalle_documento d ON d.idtransaccion = m.idtransaccion WHERE d.idpedido = @p"
+        Dim ped = {PedidoWeb(15, Nothing, "1000100001", "mercado_pago"), PedidoWeb(15, Nothing, "1000100001", "visa_net")}
         Try
             Using pantalla As New FacturarPedidos
                 Facturar(pantalla, ped(0), "001")
                 Facturar(pantalla, ped(1), "001")
             End Using
-            Assert.Equal("019 59.00", Ejecutar(pagos, "@p", ped(0)))
-            Assert.Equal(DBNull.Value, Ejecutar(pagos, "@p", ped(1)))
+            Assert.Equal("019 59.00", Pagos(ped(0)))
+            Assert.Equal(DBNull.Value, Pagos(ped(1)))
         Finally
-            For Each p In ped
-                Ejecutar("DELETE FROM movimiento_documento WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", p)
-                Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion IN (SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p)", "@p", p)
-                Ejecutar("DELETE FROM detalle_documento WHERE idpedido = @p", "@p", p)
-                Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", p)
-                Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", p)
-            Next
+            BorrarPedidos(ped)
+        End Try
+    End Sub
+
+    ''' <summary>FacturarPedidosLinio (65) bills two web orders one after the other from one window: after a save the detail shows the order the
+    ''' list then focuses, with its own seller, and the guide's next number is offered, so the second is saved with its own line on a guide and
+    ''' without the first's Mercado Pago payment (the seller was a fixed 2154 that the finder emptied and the guide number was left empty: ""
+    ''' to Integer; the first's 019 line stayed for the next order).</summary>
+    <Fact>
+    Public Sub FacturarPedidosLinioFacturaElSegundoPedidoConSusLineasYSinElPagoDelPrimero()
+        Dim ped = {PedidoWeb(1, "002", "1000100001", "visa_net"), PedidoWeb(1, "002", "1000100002", "mercado_pago")}
+        Try
+            Using pantalla As New FacturarPedidosLinio
+                pantalla.Show()
+                Ctl(pantalla, "cbAlmacen").EditValue = "91"
+                Ctl(pantalla, "btnBuscar").PerformClick()
+                Terminado(Ctl(pantalla, "hiloDatos"))
+                Dim gv = Ctl(pantalla, "gvPrincipal")
+                gv.FocusedRowHandle = Enumerable.Range(0, gv.RowCount).First(Function(i) CInt(gv.GetRowCellValue(i, "idpedido")) = ped(1))
+                pantalla.verDetalle()
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                pantalla.Grabar_Venta()
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                Assert.Equal(ped(0), CInt(gv.GetFocusedRowCellValue("idpedido")))
+                pantalla.Grabar_Venta()
+            End Using
+            Assert.Equal("1000100001 1 005", Ejecutar("SELECT d.codigo_producto || ' ' || CAST(d.cantidad AS int) || ' ' || k.codigo_documento FROM detalle_documento d " &
+                                                      "JOIN kardex k ON k.idtransaccion = d.idtransaccion WHERE d.idpedido = @p", "@p", ped(0)))
+            Assert.Equal(DBNull.Value, Pagos(ped(0)))
+        Finally
+            BorrarPedidos(ped)
+        End Try
+    End Sub
+
+    ''' <summary>Ventas Formas Pago (88) counts the Mercado Pago payment (019) of a web order invoiced in 64, under its name (no payment form 019
+    ''' was seeded, so the day's 019 payments were left out).</summary>
+    <Fact>
+    Public Sub VentasFormasPagoCuentaElPagoMercadoPagoDeUnPedidoWeb()
+        Dim pagos = Function()
+                        Using pantalla As New VentasFormasPago
+                            pantalla.Show()
+                            Ctl(pantalla, "btnBuscar").PerformClick()
+                            Terminado(Ctl(pantalla, "hiloDatos"))
+                            Return CType(Ctl(pantalla, "gcPrincipal").DataSource, DataTable).Select("codigo_forma_pagoventa = '019' AND codigo_moneda = '01'")
+                        End Using
+                    End Function
+        Dim antes = pagos().Sum(Function(r) CInt(r("cantidad")))
+        Dim ped = PedidoWeb(15, Nothing, "1000100001", "mercado_pago")
+        Try
+            Using pantalla As New FacturarPedidos
+                Facturar(pantalla, ped, "001")
+            End Using
+            Assert.Equal("MERCADO PAGO " & (antes + 1), String.Join(",", pagos().Select(Function(r) r("forma_pagoventa") & " " & CInt(r("cantidad")))))
+        Finally
+            BorrarPedidos({ped})
         End Try
     End Sub
 

@@ -290,6 +290,25 @@ Public Class PantallasOtrasTests
         Assert.Equal("5.90 84.00,0.00 89.90,", mostrado)
     End Sub
 
+    ''' <summary>GeneraDocMasivos (66) saves no payment line for an order not paid through Mercado Pago, invoiced after one that is, which
+    ''' keeps its own 019 line (the second took the first's: a cuenta 89.90).</summary>
+    <Fact>
+    Public Sub GeneraDocMasivosNoDaAlPedidoSinMercadoPagoElPagoDelAnterior()
+        Dim ped = {"mercado_pago", Nothing}.Select(Function(g) New Pedidos_BE With {.IDPERSONA = 3, .IDALMACEN = 1, .IDSUCURSAL = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003",
+            .FLAG_PRECIO_IMPONIBLE = "N", .PAYMENT_GATEWAY = g, .IMPORTE_TOTAL = 89.9D, .Detalles = New List(Of Pedidos_BE.DetalleBE)({
+                New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 1, .PRECIO_UNITARIO = 89.9D, .PRECIO_PUBLICO = 76.1864D, .IMPORTE_TOTAL = 89.9D}})}).ToArray()
+        Using pantalla As New GeneraDocMasivos
+            pantalla.Show()
+            For Each p In ped
+                Aprobado(p)
+                Elegido(pantalla, p)
+                Facturado(pantalla)
+            Next
+        End Using
+        Assert.Equal({"019 89.90", ""}, ped.Select(Function(p) CStr(Ejecutar("SELECT COALESCE(string_agg(m.codigo_forma_pagoventa || ' ' || m.importe, ','), '') FROM movimiento_documento m " &
+                                                                            "WHERE m.idtransaccion IN (SELECT idtransaccion FROM cabecera_documento WHERE idpedido = @p)", "@p", p.IDPEDIDO))))
+    End Sub
+
     Private Shared Sub Aprobado(ped As Pedidos_BE)
         Dim BL As New TelviZo.BusinessLogic.Pedidos_BL
         Assert.True(BL.nuevo(ped))
