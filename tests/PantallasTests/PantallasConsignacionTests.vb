@@ -65,7 +65,7 @@ Public Class PantallasConsignacionTests
             Using principal As New Principal
                 principal.Show()
                 Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
-                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
+                Enfocar(vista, consignacion)
                 MarcarEnfocada(liquidacion)
                 vista.SetFocusedRowCellValue("por_facturar", 2D)
                 Ctl(liquidacion, "btnFactura").PerformClick()
@@ -135,14 +135,13 @@ Public Class PantallasConsignacionTests
             Using principal As New Principal
                 principal.Show()
                 Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
-                Dim Fila = Sub() vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
-                Fila()
+                Enfocar(vista, consignacion)
                 MarcarEnfocada(liquidacion)
                 vista.SetFocusedRowCellValue("por_facturar", 2D)
                 Ctl(liquidacion, "btnFactura").PerformClick()
                 Confirmando(AddressOf Application.OpenForms.OfType(Of Tran_Documento_Venta_Edit).Last().Grabar)
                 Terminado(Ctl(liquidacion, "BackgroundWorker1"))
-                Fila()
+                Enfocar(vista, consignacion)
                 vista.SetFocusedRowCellValue("por_devolver", 1D)
                 Confirmando(Sub() Ctl(liquidacion, "btnDevolucion").PerformClick())
                 Terminado(Ctl(liquidacion, "BackgroundWorker1"))
@@ -175,8 +174,7 @@ Public Class PantallasConsignacionTests
             Using principal As New Principal
                 principal.Show()
                 Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
-                Dim Fila = Sub() vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
-                Fila()
+                Enfocar(vista, consignacion)
                 MarcarEnfocada(liquidacion)
                 vista.SetFocusedRowCellValue("por_devolver", 2D)
                 Confirmando(Sub() Ctl(liquidacion, "btnDevolucion").PerformClick())
@@ -184,7 +182,7 @@ Public Class PantallasConsignacionTests
                 PantallasComprasInventarioTests.AnularEnMovInternos(CInt(Ejecutar("SELECT MAX(idkardex) FROM kardex WHERE codigo_documento = '007' AND idpersona = 15 AND flag_consignacion = 'S'")))
                 liquidacion.actualizar()
                 Terminado(Ctl(liquidacion, "BackgroundWorker1"))
-                Fila()
+                Enfocar(vista, consignacion)
                 Assert.Equal(3D, CDec(vista.GetFocusedRowCellValue("cantidad")))
                 Dim partes = PartesDeSalidaEn(principal, consignacion)
                 Clic(partes)
@@ -268,7 +266,7 @@ Public Class PantallasConsignacionTests
             Using principal As New Principal
                 principal.Show()
                 Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
-                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
+                Enfocar(vista, consignacion)
                 MarcarEnfocada(liquidacion)
                 vista.SetFocusedRowCellValue("por_facturar", 2D)
                 Ctl(liquidacion, "btnFactura").PerformClick()
@@ -285,10 +283,21 @@ Public Class PantallasConsignacionTests
 
     ''' <summary>A consignment to customer 15 of 3 CAJA (6000100001) at 15.00, as 36 saves it.</summary>
     Private Shared Function ConsignacionDeTresCajas() As Integer
-        Return Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
-            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Codigo_forpag = "001", .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100001",
-            .Codigo_UniMed = "01", .Glosa_detalle = "", .Partida = "", .Cantidad = 3, .Precio_Unitario = 15, .Importe_subtotal = 38.14D, .Importe_impuesto = 6.86D, .Importe_total = 45}}})
+        Return Consignacion("6000100001", 3, 15, 0, 38.14D, 6.86D, Nothing)
     End Function
+
+    ''' <summary>A consignment to customer 15 of one line, as 36 saves it; flag: its prices without IGV (S) or with it (N).</summary>
+    Private Shared Function Consignacion(producto As String, cantidad As Decimal, precio As Decimal, descuento As Decimal, subtotal As Decimal, impuesto As Decimal, flag As String) As Integer
+        Return Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
+            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Codigo_forpag = "001", .flag_precio_imponible = flag, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {
+            .Codigo_Producto = producto, .Codigo_UniMed = "01", .Glosa_detalle = "", .Partida = "", .Cantidad = cantidad, .Precio_Unitario = precio, .Porc_descuento = descuento,
+            .Importe_subtotal = subtotal, .Importe_impuesto = impuesto, .Importe_total = subtotal + impuesto}}})
+    End Function
+
+    ''' <summary>Focuses the line of the consignment in 25's grid.</summary>
+    Private Shared Sub Enfocar(vista As Object, consignacion As Integer)
+        vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
+    End Sub
 
     ''' <summary>Liquidación de Consignaciones (25, its menu row) with customer 15's consignments listed.</summary>
     Private Shared Function LiquidacionDelCliente(principal As Principal) As LiquidiacionConsignaciones
@@ -330,17 +339,13 @@ Public Class PantallasConsignacionTests
     ''' with it (N) at 118.00, both ticked, Genera Factura bills each at its consignment's amount: 127.44 + 118.00.</summary>
     <Fact>
     Public Sub Liquidacion_factura_cada_linea_en_la_base_de_su_consignacion()
-        Dim consignacion = Function(flag As String, precio As Decimal, descuento As Decimal, subtotal As Decimal, impuesto As Decimal) Kardex_BL.NuevaConsignacion(New Kardex_BE With {
-            .IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15,
-            .flag_precio_imponible = flag, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Codigo_UniMed = "01",
-            .Glosa_detalle = "", .Cantidad = 1, .Precio_Unitario = precio, .Porc_descuento = descuento, .Importe_subtotal = subtotal, .Importe_impuesto = impuesto, .Importe_total = subtotal + impuesto}}})
-        Dim ids = {consignacion("S", 120, 10, 108, 19.44D), consignacion("N", 118, 0, 100, 18)}
+        Dim ids = {Consignacion("1000100002", 1, 120, 10, 108, 19.44D, "S"), Consignacion("1000100002", 1, 118, 0, 100, 18, "N")}
         Try
             Using principal As New Principal
                 principal.Show()
                 Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
                 For Each k In ids
-                    vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = k)
+                    Enfocar(vista, k)
                     MarcarEnfocada(liquidacion)
                 Next
                 Ctl(liquidacion, "btnFactura").PerformClick()
