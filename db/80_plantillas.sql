@@ -220,3 +220,47 @@ FROM (SELECT c.idtipo, CASE WHEN c.costos THEN ' (costos)' ELSE '' END AS titulo
   </Control>$$ ELSE '' END AS pie
       FROM (VALUES (5071, false), (5037, false), (5076, false), (5038, false), (5068, true), (5069, true), (5073, true), (5074, true)) c(idtipo, costos)) t
 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla p WHERE p.idtipo = t.idtipo);
+-- The template that a consignment (ConsignacionEdit, from Partes de Salida 36) prints through (Salida_por_Consignacion 5028): it binds
+-- the columns of Rpt_Logistica_BL.Listar_Parte that its Imprimir fills.
+INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
+SELECT 5028, 'SALIDA POR CONSIGNACION', $$<?xml version="1.0" encoding="utf-8"?>
+<XtraReport DataMember="" Landscape="false" DisplayName="Salida por consignación">
+  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="100">
+    <Control Type="XRLabel" Name="lb_empresa" Text="" Visible="true" X="0" Y="0" Width="650" Height="20">
+      <Binding Property="Text" Member="empresa" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_movimiento" Text="" Visible="true" X="0" Y="20" Width="650" Height="20">
+      <Binding Property="Text" Member="movimiento" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_documento" Text="" Visible="true" X="0" Y="40" Width="650" Height="20">
+      <Expression Event="BeforePrint" Property="Text" Value="'Nro: ' + [documento]" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_fecha" Text="" Visible="true" X="0" Y="60" Width="650" Height="20">
+      <Binding Property="Text" Member="fecha" Format="{0:dd/MM/yyyy}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_razon_social" Text="" Visible="true" X="0" Y="80" Width="650" Height="20">
+      <Binding Property="Text" Member="razon_social" Format="" Parameter="" />
+    </Control>
+  </Control>
+  <Control Type="DetailBand" Name="Detail" Text="" Visible="true" X="0" Y="0" Width="0" Height="20">
+    <Control Type="XRLabel" Name="lb_codigo_producto" Text="" Visible="true" X="0" Y="0" Width="100" Height="20">
+      <Binding Property="Text" Member="codigo_producto" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_producto" Text="" Visible="true" X="100" Y="0" Width="250" Height="20">
+      <Binding Property="Text" Member="producto" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_cantidad" Text="" Visible="true" X="350" Y="0" Width="60" Height="20">
+      <Binding Property="Text" Member="cantidad" Format="{0:n2}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_um" Text="" Visible="true" X="410" Y="0" Width="50" Height="20">
+      <Binding Property="Text" Member="um" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_precio_unitario" Text="" Visible="true" X="460" Y="0" Width="90" Height="20">
+      <Binding Property="Text" Member="precio_unitario" Format="{0:n2}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_importe_total_item" Text="" Visible="true" X="550" Y="0" Width="100" Height="20">
+      <Binding Property="Text" Member="importe_total_item" Format="{0:n2}" Parameter="" />
+    </Control>
+  </Control>
+</XtraReport>$$, 'S'
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 5028);

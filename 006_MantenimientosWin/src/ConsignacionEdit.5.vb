@@ -44,7 +44,7 @@ Partial Public Class ConsignacionEdit
                     rp("linea") = Neg_FamiliaLinea.Linea
                     rp("codigo_referencia") = Neg_Producto.Codigo_Barras
                     rp("cantidad") = r.Item("cantidad")
-                    rp("um") = r.Item("unidad_medida")
+                    rp("um") = r.Item("codigo_unimed")
                     rp("tipo_cambio") = Me.txtTipoCambio.EditValue
                     rp("moneda") = Me.cbMoneda.Text
                     ' Assumes the customer search has loaded at least one row.

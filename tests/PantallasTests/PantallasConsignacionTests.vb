@@ -281,6 +281,31 @@ Public Class PantallasConsignacionTests
         End Try
     End Sub
 
+    ''' <summary>Partes de Salida (36): Imprimir [F6] of a saved consignment of 3 CAJA previews it through the layout of its type (5028): its line's
+    ''' product, quantity, unit, price and total, the customer and the document number.</summary>
+    <Fact>
+    Public Sub Partes_de_salida_imprime_la_consignacion()
+        Dim consignacion = ConsignacionDeTresCajas()
+        Try
+            Using principal As New Principal
+                principal.Show()
+                PartesDeSalidaEn(principal, consignacion).Editar()
+                Using consignada = Application.OpenForms.OfType(Of ConsignacionEdit).Last()
+                    Ctl(consignada, "btnImprimir").PerformClick()
+                    Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(v) v.Text = "Salida por consignación")
+                    Dim texto = vista.Controls.OfType(Of TextBox).Single().Text
+                    vista.Close()
+                    Dim linea = DirectCast(Ctl(consignada, "gcPrincipal").DataSource, DataTable).Rows(0)   ' its total as 36 shows it
+                    Assert.Contains($"6000100001  CAJA PLASTICA  3.00  01  15.00  {CDec(linea("importe_total")):n2}", texto)
+                    Assert.Contains("CLIENTE DEMO S.A.C.", texto)
+                    Assert.Contains("Nro: " & CInt(Ejecutar("SELECT numero_documento FROM kardex WHERE idkardex = @k", "@k", consignacion)).ToString("000000"), texto)
+                End Using
+            End Using
+        Finally
+            Kardex_BL.Anula(consignacion, 0)
+        End Try
+    End Sub
+
     ''' <summary>A consignment to customer 15 of 3 CAJA (6000100001) at 15.00, as 36 saves it.</summary>
     Private Shared Function ConsignacionDeTresCajas() As Integer
         Return Consignacion("6000100001", 3, 15, 0, 38.14D, 6.86D, Nothing)
