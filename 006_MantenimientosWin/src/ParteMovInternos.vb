@@ -400,6 +400,9 @@ Public Class ParteMovInternos
                     If GridView1.GetFocusedRowCellValue("codigo_estado") <> "05" Or (GridView1.GetFocusedRowCellValue("codigo_estado") = "05") Then
 
                         Dim _IdDocumentoRef As Integer = GridView1.GetFocusedRowCellValue("idkardex_origen")
+                        ' A transfer's entry is linked to its exit too, while the exit stands: the document it refers to, which names it as its destination.
+                        Dim _Salida As Kardex_BE = Kardex_BL.Obtener_Cabecera(GridView1.GetFocusedRowCellValue("idkardex_referencia"))
+                        If _IdDocumentoRef = 0 AndAlso _Salida.Idkardex_destino = GridView1.GetFocusedRowCellValue("idkardex") AndAlso _Salida.Codigo_Estado <> "05" Then _IdDocumentoRef = _Salida.IdKardex
 
                         ' A document with idkardex_origen > 0 is linked to another and is refused.
                         ' The source number is padded to six digits, e.g. 123 → "000123".
@@ -446,6 +449,11 @@ Public Class ParteMovInternos
                                 If TelviZo.BusinessLogic.Kardex_BL.Anula(_IdKardex, _Auditoria, RSerie, cbAlmacen.EditValue, GridView1.GetFocusedRowCellValue("idvoucher")) Then
                                     AlertControl1.Show(Me, "Anulado", "Se anulo el Parte de Entrada N°: " & _Documento,
                                                        "", My.Resources.ok)
+                                    ' A transfer's exit takes its opposite entry (idkardex_destino) with it, as Partes de Salida does.
+                                    Dim _Destino As Kardex_BE = Kardex_BL.Obtener_Cabecera(GridView1.GetFocusedRowCellValue("idkardex_destino"))
+                                    If _Destino.IdKardex > 0 AndAlso Kardex_BL.Anula(_Destino.IdKardex, _Destino.IdAuditoria, _Destino.Codigo_Documento, _Destino.IdAlmacen, 0) Then
+                                        AlertControl1.Show(Me, "Anulado", "Se anulo el Parte de Entrada por transferencia N°: " & Format(_Destino.Numero_Documento, "000000"), "", My.Resources.ok)
+                                    End If
                                     Actualizar()
                                 Else
                                     AlertControl1.Show(Me, "Error", "No se anulo el Parte de Entrada N°: " & _Documento,

@@ -258,7 +258,7 @@ Public Class Kardex_BL
                            "AND (@IdAlmacen = 0 OR a.idalmacen = @IdAlmacen)", Datos.DeBE(BE))
     End Function
 
-    ''' <summary>Annuls the document (state 05) and the documents made from it (its opposite entry).</summary>
+    ''' <summary>Annuls the document (state 05); the screen that annuls a transfer's exit annuls its opposite entry (idkardex_destino) itself.</summary>
     Public Shared Function Anula(ByVal IdKardex As Object, ByVal IdAuditoria As Object, ByVal Documento As Object, ByVal IdAlmacen As Object, ByVal IdVoucher As Object) As Boolean
         ' A consignment part of which is invoiced or returned is kept: its sold and returned units left or came back with their own documents.
         If Id(Datos.Escalar("SELECT COUNT(*) FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idkardex = @k AND k.flag_consignacion = 'S' " &

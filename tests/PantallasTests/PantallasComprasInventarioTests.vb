@@ -396,6 +396,17 @@ Public Class PantallasComprasInventarioTests
         Next
     End Sub
 
+    ''' <summary>Mov. Internos (199): Anular of a transfer's exit (ALMACEN PRINCIPAL to CD TELAS) annuls its entry too, so CD TELAS gives its units back.</summary>
+    <Fact>
+    Public Sub MovInternosAnulaLaSalidaDeUnaTransferenciaConSuIngreso()
+        Dim stock = Kardex_BL.buscarStock("6000100002", 510)
+        Dim parte = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = 510, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D,
+            .Fecha = Now, .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100002", .Codigo_UniMed = "01", .Partida = "", .Cantidad = 2}})},
+            New Kardex_BE With {.IdAlmacen = 510, .Codigo_Documento = "007", .IdMovimiento = 4, .idalmacen_origen = 1, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now}, Nothing, Nothing, Nothing)
+        AnularEnMovInternos(parte)
+        Assert.Equal({"05", CStr(stock)}, {CStr(Ejecutar("SELECT codigo_estado FROM kardex WHERE idkardex_referencia = @k", "@k", parte)), CStr(Kardex_BL.buscarStock("6000100002", 510))})
+    End Sub
+
     ''' <summary>Mov. Internos' list (its menu row) on ALMACEN PRINCIPAL: Anular [F3] of the parte's row, answered Sí.</summary>
     Friend Shared Sub AnularEnMovInternos(id As Integer)
         General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
