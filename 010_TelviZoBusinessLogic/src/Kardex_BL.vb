@@ -268,8 +268,8 @@ Public Class Kardex_BL
             Saldos(l, Id(IdKardex), -1)
             Dim n = l.Ejecutar("UPDATE kardex SET codigo_estado = '05', idauditoria = @aud WHERE idkardex = @k AND codigo_estado <> '05'", "@k", Id(IdKardex), "@aud", aud)
             ' A consignment's return (25) gives its consigned lines back what it returned, which no longer list it.
-            l.Ejecutar("UPDATE detalle_kardex SET cantidad_devuelta = cantidad_devuelta - m.cantidad FROM (SELECT idkardex, codigo_producto, SUM(cantidad) AS cantidad FROM detalle_kardex_movimiento " &
-                       "WHERE idkardex_referencia = @k GROUP BY idkardex, codigo_producto) m WHERE detalle_kardex.idkardex = m.idkardex AND detalle_kardex.codigo_producto = m.codigo_producto", "@k", Id(IdKardex))
+            l.Ejecutar(Repartir("SELECT idkardex, codigo_producto, 0 AS f, -SUM(cantidad) AS dv FROM detalle_kardex_movimiento WHERE idkardex_referencia = @k GROUP BY idkardex, codigo_producto"),
+                       "@k", Id(IdKardex))
             l.Ejecutar("DELETE FROM detalle_kardex_movimiento WHERE idkardex_referencia = @k", "@k", Id(IdKardex))
             l.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", Id(IdKardex))
             l.Confirmar()
@@ -473,7 +473,8 @@ Public Class Kardex_BL
     ''' Filtro is given SQL over the document (alias f).</summary>
     Public Shared Function traerDetallePorCliente(ByVal IdPersona As Object, ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT d.idkardex, d.secuencia, f.idalmacen, f.fecha AS fecha_emision, CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS documento, " &
-            "CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20)) AS guia_remision, f.nombre AS persona, f.codigo_moneda, d.codigo_producto, p.producto, " &
+            "COALESCE((SELECT CAST(g.numero_serie AS varchar(10)) || '-' || CAST(g.numero_documento AS varchar(20)) FROM kardex g WHERE g.idkardex = d.idkardex_referencia), " &
+            "CAST(f.numero_serie AS varchar(10)) || '-' || CAST(f.numero_documento AS varchar(20))) AS guia_remision, f.nombre AS persona, f.codigo_moneda, d.codigo_producto, p.producto, " &
             "d.codigo_unimed, (SELECT u.codigo_tributario FROM unidad_medida u WHERE u.codigo_unimed = d.codigo_unimed) AS codigo_unimed_sunat, d.cantidad - d.cantidad_facturada - d.cantidad_devuelta AS cantidad, d.cantidad_devuelta, d.cantidad_facturada, d.precio_unitario, d.costo_movimiento / NULLIF(d.cantidad, 0) AS costo_unit_soles, " &
             "d.costo_movimientod / NULLIF(d.cantidad, 0) AS costo_unit_dolares, d.porc_descuento, d.importe_subtotal, d.importe_impuesto, CAST(0 AS numeric(18,2)) AS importe_total, p.flag_inafecto, " &
             "COALESCE(f.flag_precio_imponible, 'N') AS flag_precio_imponible FROM kardex f JOIN detalle_kardex d ON d.idkardex = f.idkardex " &
@@ -481,16 +482,27 @@ Public Class Kardex_BL
             Datos.Filtro(Filtro) & " ORDER BY f.fecha, d.idkardex, d.secuencia", "@p", Id(IdPersona))
     End Function
 
+    ''' <summary>Adds to the invoiced (f) and returned (dv) totals of each exit's product that Cambios (SQL: idkardex, codigo_producto, f, dv) lists,
+    ''' and spreads the totals over the product's lines as Reemplazar does: in sequence, each up to its quantity, invoiced first.</summary>
+    Private Shared Function Repartir(Cambios As String) As String
+        Return "UPDATE detalle_kardex SET cantidad_facturada = LEAST(x.cantidad, GREATEST(x.f - x.antes, 0)), " &
+            "cantidad_devuelta = LEAST(x.cantidad, GREATEST(x.f + x.dv - x.antes, 0)) - LEAST(x.cantidad, GREATEST(x.f - x.antes, 0)) " &
+            "FROM (SELECT d.idkardex, d.secuencia, d.cantidad, SUM(d.cantidad) OVER (PARTITION BY d.idkardex, d.codigo_producto ORDER BY d.secuencia) - d.cantidad AS antes, " &
+            "SUM(d.cantidad_facturada) OVER (PARTITION BY d.idkardex, d.codigo_producto) + c.f AS f, SUM(d.cantidad_devuelta) OVER (PARTITION BY d.idkardex, d.codigo_producto) + c.dv AS dv " &
+            "FROM detalle_kardex d JOIN (" & Cambios & ") c ON c.idkardex = d.idkardex AND c.codigo_producto = d.codigo_producto) x " &
+            "WHERE detalle_kardex.idkardex = x.idkardex AND detalle_kardex.secuencia = x.secuencia"
+    End Function
+
     ''' <summary>Settles consigned lines with the document just made from them: each line of Kardex names (Idkardex) the consignment exit it
-    ''' comes from; with a sale (IdTransaccion) its quantity is invoiced, otherwise (a return, document IdKardex) it is returned; each is kept in
-    ''' detalle_kardex_movimiento, whose returns and sales Partes de Salida (consignaciones) lists under the exit.</summary>
+    ''' comes from; with a sale (IdTransaccion) its quantity is invoiced, otherwise (a return, document IdKardex) it is returned, over the exit's
+    ''' lines of its product (Repartir); each is kept in detalle_kardex_movimiento, whose returns and sales Partes de Salida (consignaciones) lists under the exit.</summary>
     Public Shared Sub movimientoKardex(ByVal Kardex As Kardex_BE, ByVal IdKardex As Object, ByVal IdTransaccion As Object)
         If Kardex Is Nothing OrElse Kardex.Detalles Is Nothing Then Return
-        Dim col = If(Id(IdTransaccion) > 0, "cantidad_facturada", "cantidad_devuelta")
+        Dim col = If(Id(IdTransaccion) > 0, "@c AS f, 0 AS dv", "0 AS f, @c AS dv")
         Using l As New Datos.Lote()
             For Each d In Kardex.Detalles
                 If d.Idkardex <= 0 Then Continue For
-                l.Ejecutar("UPDATE detalle_kardex SET " & col & " = " & col & " + @c WHERE idkardex = @k AND codigo_producto = @p", "@c", d.Cantidad, "@k", d.Idkardex, "@p", d.Codigo_Producto)
+                l.Ejecutar(Repartir("SELECT @k AS idkardex, @p AS codigo_producto, " & col), "@c", d.Cantidad, "@k", d.Idkardex, "@p", d.Codigo_Producto)
                 l.Ejecutar("INSERT INTO detalle_kardex_movimiento (idkardex, codigo_producto, cantidad, idkardex_referencia, idtransaccion_referencia) VALUES (@k, @p, @c, NULLIF(@ref, 0), NULLIF(@t, 0))",
                            "@k", d.Idkardex, "@p", d.Codigo_Producto, "@c", d.Cantidad, "@ref", Id(IdKardex), "@t", Id(IdTransaccion))
                 l.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", d.Idkardex)
@@ -512,13 +524,12 @@ Public Class Kardex_BL
     End Sub
 
     ''' <summary>The sale IdTransaccion, live, annulled or deleted gives back to invoicing what each of its lines took from the exit it names
-    ''' (detalle_documento.idkardex): its quantity from that exit's line of its product; the exit then names its latest other live invoice, or none,
+    ''' (detalle_documento.idkardex): its quantity from that exit's lines of its product (Repartir); the exit then names its latest other live invoice, or none,
     ''' and no longer lists the sale (detalle_kardex_movimiento).</summary>
     Friend Shared Sub DevolverGuias(l As Datos.Lote, IdTransaccion As Integer)
         Const Lineas As String = "FROM detalle_documento x JOIN cabecera_documento c ON c.idtransaccion = x.idtransaccion WHERE x.idtransaccion = @id AND c.codigo_estado <> '05' AND x.idkardex > 0"
         Const Guias As String = "(SELECT x.idkardex " & Lineas & ")"
-        l.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = cantidad_facturada - LEAST(cantidad_facturada, x.cantidad) FROM (SELECT x.idkardex, x.codigo_producto, SUM(x.cantidad) AS cantidad " &
-                   Lineas & " GROUP BY x.idkardex, x.codigo_producto) x WHERE detalle_kardex.idkardex = x.idkardex AND detalle_kardex.codigo_producto = x.codigo_producto", "@id", IdTransaccion)
+        l.Ejecutar(Repartir("SELECT x.idkardex, x.codigo_producto, -SUM(x.cantidad) AS f, 0 AS dv " & Lineas & " GROUP BY x.idkardex, x.codigo_producto"), "@id", IdTransaccion)
         l.Ejecutar(Pedidos_BL.Estado & "(SELECT idpedido FROM detalle_kardex WHERE idkardex IN " & Guias & ")", "@id", IdTransaccion)
         l.Ejecutar("UPDATE kardex SET (codigo_documento_factura, numero_documento_factura) = (SELECT COALESCE(MAX(v.codigo_documento), ''), COALESCE(MAX(v.documento), '') " &
                    "FROM cabecera_documento v WHERE v.idtransaccion = (SELECT MAX(y.idtransaccion) FROM detalle_documento y JOIN cabecera_documento z ON z.idtransaccion = y.idtransaccion " &

@@ -311,17 +311,20 @@ Public Class PantallasConsignacionTests
         Return Consignacion("6000100001", 3, 15, 0, 38.14D, 6.86D, Nothing)
     End Function
 
-    ''' <summary>A consignment to customer 15 of one line, as 36 saves it; flag: its prices without IGV (S) or with it (N).</summary>
-    Private Shared Function Consignacion(producto As String, cantidad As Decimal, precio As Decimal, descuento As Decimal, subtotal As Decimal, impuesto As Decimal, flag As String) As Integer
+    ''' <summary>A consignment to customer 15 of one line, as 36 saves it; flag: its prices without IGV (S) or with it (N); otra: the units of a
+    ''' second line of the same product and price, after it (its amounts pro rata).</summary>
+    Private Shared Function Consignacion(producto As String, cantidad As Decimal, precio As Decimal, descuento As Decimal, subtotal As Decimal, impuesto As Decimal, flag As String,
+                                         Optional otra As Decimal = 0) As Integer
+        Dim linea = Function(c As Decimal) New Kardex_BE.DetalleBE With {.Codigo_Producto = producto, .Codigo_UniMed = "01", .Glosa_detalle = "", .Partida = "", .Cantidad = c,
+            .Precio_Unitario = precio, .Porc_descuento = descuento, .Importe_subtotal = subtotal * c / cantidad, .Importe_impuesto = impuesto * c / cantidad, .Importe_total = (subtotal + impuesto) * c / cantidad}
         Return Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
-            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Codigo_forpag = "001", .flag_precio_imponible = flag, .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {
-            .Codigo_Producto = producto, .Codigo_UniMed = "01", .Glosa_detalle = "", .Partida = "", .Cantidad = cantidad, .Precio_Unitario = precio, .Porc_descuento = descuento,
-            .Importe_subtotal = subtotal, .Importe_impuesto = impuesto, .Importe_total = subtotal + impuesto}}})
+            .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Codigo_forpag = "001", .flag_precio_imponible = flag,
+            .Detalles = {linea(cantidad), linea(otra)}.Where(Function(d) d.Cantidad > 0).ToList()})
     End Function
 
-    ''' <summary>Focuses the line of the consignment in 25's grid.</summary>
+    ''' <summary>Focuses the (first) line of the consignment in 25's grid.</summary>
     Private Shared Sub Enfocar(vista As Object, consignacion As Integer)
-        vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).Single(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
+        vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idkardex")) = consignacion)
     End Sub
 
     ''' <summary>Liquidación de Consignaciones (25, its menu row) with customer 15's consignments listed.</summary>
@@ -359,6 +362,52 @@ Public Class PantallasConsignacionTests
     Private Shared Function Ids(partes As consignaciones, grilla As String, campo As String) As Integer()
         Return DirectCast(Ctl(partes, grilla).DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(campo))).ToArray()
     End Function
+
+    ''' <summary>Liquidación de Consignaciones (25): a consignment of CAJA on two lines (3 and 4), only the first ticked, Genera Factura and Grabar
+    ''' settle its 3 and 25 still offers the other's 4.</summary>
+    <Fact>
+    Public Sub Liquidacion_de_una_de_dos_lineas_del_producto_deja_la_otra_ofrecida()
+        Dim id = Consignacion("6000100001", 3, 15, 0, 38.14D, 6.86D, Nothing, 4), factura = 0
+        Dim pendientes = Function() Kardex_BL.traerDetallePorCliente(15, "f.idkardex = " & id).Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("cantidad"))).ToArray()
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim liquidacion = LiquidacionDelCliente(principal)
+                Enfocar(Ctl(liquidacion, "gvLiquidacion"), id)
+                MarcarEnfocada(liquidacion)
+                Ctl(liquidacion, "btnFactura").PerformClick()
+                Confirmando(AddressOf Application.OpenForms.OfType(Of Tran_Documento_Venta_Edit).Last().Grabar)
+            End Using
+            factura = CInt(Ejecutar("SELECT MAX(idtransaccion) FROM detalle_documento WHERE idkardex = @k", "@k", id))
+            Assert.Equal({0D, 4D}, pendientes())
+        Finally
+            If factura > 0 Then PantallasFinanzasTests.AnularEnRegDocVentas(factura)
+            Kardex_BL.Anula(id, 0)
+        End Try
+    End Sub
+
+    ''' <summary>Liquidación de Consignaciones (25): the line of a consignment whose guide Generar Guías made in Partes de Salida (36) shows that
+    ''' guide's series-number as Guía Remisión.</summary>
+    <Fact>
+    Public Sub Liquidacion_muestra_la_guia_de_la_linea()
+        Dim consignacion = ConsignacionDeTresCajas(), guia = 0
+        Try
+            Using principal As New Principal
+                principal.Show()
+                PartesDeSalidaEn(principal, consignacion).Editar()
+                Using consignada = Application.OpenForms.OfType(Of ConsignacionEdit).Last()
+                    Confirmando(Sub() Ctl(consignada, "btnGeneraGuias").PerformClick())
+                End Using
+                guia = CInt(Ejecutar("SELECT MAX(idkardex) FROM kardex WHERE idkardex_consignacion = @k AND codigo_documento = '005'", "@k", consignacion))
+                Dim vista = Ctl(LiquidacionDelCliente(principal), "gvLiquidacion")
+                Enfocar(vista, consignacion)
+                Assert.Equal(CStr(Ejecutar("SELECT numero_serie || '-' || numero_documento FROM kardex WHERE idkardex = @g", "@g", guia)), CStr(vista.GetFocusedRowCellValue("guia_remision")))
+            End Using
+        Finally
+            Kardex_BL.Anula(guia, 0)
+            Kardex_BL.Anula(consignacion, 0)
+        End Try
+    End Sub
 
     ''' <summary>Liquidación de Consignaciones (25): JEAN NEGRO of a consignment priced without IGV (S) at 120.00 with 10 % off and of one priced
     ''' with it (N) at 118.00, both ticked, Genera Factura bills each at its consignment's amount: 127.44 + 118.00.</summary>
