@@ -73,7 +73,7 @@ Public Class VentasBI_BL
         Return Datos.Tabla("SELECT DISTINCT p.idpersona, p.persona, p.numero_identidad, p.persona AS TXD FROM cabecera_documento c INNER JOIN persona p ON p.idpersona = c.idpersona ORDER BY p.persona")
     End Function
 
-    ''' <summary>Warehouse movements between the dates (a: movement line, b: product); Filtro is given SQL over them. A sale's movement
+    ''' <summary>Warehouse movements between the dates, annulled documents (05) left out as Movimientos leaves them (a: movement line, b: product); Filtro is given SQL over them. A sale's movement
     ''' (flag_venta) gives its sale document (doc_vta): other movements keep other ids in idtransaccion (a transformation its own).</summary>
     Public Shared Function DMMovimiento(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
         Return Datos.Tabla("SELECT a.*, b.producto, b.producto2, b.codigo_barras, b.codigo_padre, b.categoria, b.linea, b.sublinea, b.marca, b.temporada, b.coleccion, b.origen, " &
@@ -87,7 +87,7 @@ Public Class VentasBI_BL
             "(SELECT p.persona FROM persona p WHERE p.idpersona = k.idpersona AND k.tipo_persona = 2) AS proveedor, " &
             "(SELECT MAX(s.usuario_creacion) FROM compras_orden_detalle od JOIN compras_solicitud_cabecera s ON s.idsolicitud = od.idsolicitud WHERE od.idorden = COALESCE(NULLIF(d.idorden, 0), k.idorden)) AS usuario_solicitante " &
             "FROM kardex k INNER JOIN detalle_kardex d ON d.idkardex = k.idkardex " &
-            "WHERE k.fecha >= @d AND k.fecha < @h) a LEFT JOIN (SELECT p.*, p.codigo_categoria AS idcategoria FROM producto p) b ON b.codigo_producto = a.codigo_producto " &
+            "WHERE k.codigo_estado <> '05' AND k.fecha >= @d AND k.fecha < @h) a LEFT JOIN (SELECT p.*, p.codigo_categoria AS idcategoria FROM producto p) b ON b.codigo_producto = a.codigo_producto " &
             "LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen ad ON ad.idalmacen = a.idalmacen_destino LEFT JOIN empresa e ON e.idempresa = a.idempresa WHERE 1 = 1" &
             Datos.Filtro(Filtro) & " ORDER BY a.fecha, a.idkardex", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1))
     End Function

@@ -407,6 +407,26 @@ Public Class PantallasComprasInventarioTests
         Assert.Equal({"05", CStr(stock)}, {CStr(Ejecutar("SELECT codigo_estado FROM kardex WHERE idkardex_referencia = @k", "@k", parte)), CStr(Kardex_BL.buscarStock("6000100002", 510))})
     End Sub
 
+    ''' <summary>Análisis de Movimientos (329, its menu row), today, of two transfers ALMACEN PRINCIPAL to CD TELAS, one annulled in Mov. Internos (199):
+    ''' only the live one's exit and entry count, as in Movimientos (200).</summary>
+    <Fact>
+    Public Sub AnalisisDeMovimientosDejaFueraLaTransferenciaAnulada()
+        Dim partes = {3, 5}.Select(Function(cantidad) Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = 510, .Codigo_Moneda = "01",
+            .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now, .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100002", .Codigo_UniMed = "01", .Partida = "", .Cantidad = cantidad}})},
+            New Kardex_BE With {.IdAlmacen = 510, .Codigo_Documento = "007", .IdMovimiento = 4, .idalmacen_origen = 1, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now}, Nothing, Nothing, Nothing)).ToList()
+        AnularEnMovInternos(partes(0))
+        Dim ids = " AND idkardex IN (" & String.Join(",", partes.Concat(partes.Select(Function(k) CInt(Ejecutar("SELECT idkardex FROM kardex WHERE idkardex_referencia = @k", "@k", k))))) & ")"
+        Using principal As New Principal
+            principal.Show()
+            Dim analisis As DMMovimientos = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "DMMovimientos"))
+            Ctl(analisis, "txtFlitro").EditValue = "6000100002"
+            Ctl(analisis, "btnBuscar").PerformClick()
+            Terminado(Ctl(analisis, "BackgroundWorker1"))
+            Dim lineas = DirectCast(Ctl(analisis, "PivotGridControl1").DataSource, DataTable)
+            Assert.Equal({5D, 5D}, {CDec(lineas.Compute("SUM(salidas)", "idalmacen = 1" & ids)), CDec(lineas.Compute("SUM(ingresos)", "idalmacen = 510" & ids))})
+        End Using
+    End Sub
+
     ''' <summary>Mov. Internos' list (its menu row) on ALMACEN PRINCIPAL: Anular [F3] of the parte's row, answered Sí.</summary>
     Friend Shared Sub AnularEnMovInternos(id As Integer)
         General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
