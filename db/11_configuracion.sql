@@ -153,7 +153,7 @@ INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, dh, codig
     ('003', 'NOTA DE CREDITO', 'NC', 'H', '07', 'S', 'S', 'N', 'S', 'S', 'S', 'S', 'N', 'N', 'N', 'N', 'N'),
     ('005', 'GUIA DE REMISION', 'GR', 'D', '09', 'N', 'N', 'S', 'S', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N'),
     ('007', 'PARTE DE ENTRADA', 'PE', 'D', '00', 'N', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N'),
-    ('008', 'NOTA DE DEBITO', 'ND', 'D', '08', 'S', 'S', 'N', 'S', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N'),
+    ('008', 'PARTE DE SALIDA', 'PS', 'H', '00', 'N', 'N', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N'),
     ('020', 'COMPROBANTE DE RETENCION', 'RET', 'H', '20', 'N', 'N', 'N', 'S', 'N', 'S', 'N', 'S', 'N', 'N', 'N', 'N'),
     ('040', 'COMPROBANTE DE PERCEPCION', 'PER', 'D', '40', 'N', 'N', 'N', 'S', 'N', 'S', 'N', 'N', 'S', 'N', 'N', 'N'),
     ('033', 'GUIA INTERNA', 'GI', 'D', '00', 'N', 'N', 'S', 'S', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N'),

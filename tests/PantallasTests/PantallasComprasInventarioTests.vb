@@ -396,13 +396,18 @@ Public Class PantallasComprasInventarioTests
         Next
     End Sub
 
-    ''' <summary>Mov. Internos (199): Anular of a transfer's exit (ALMACEN PRINCIPAL to CD TELAS) annuls its entry too, so CD TELAS gives its units back.</summary>
+    ''' <summary>Mov. Internos (199): Anular of a transfer's entry in CD TELAS is refused while its exit stands, naming the exit as a parte de salida
+    ''' (PS); Anular of the exit (ALMACEN PRINCIPAL to CD TELAS) annuls its entry too, so CD TELAS gives its units back.</summary>
     <Fact>
     Public Sub MovInternosAnulaLaSalidaDeUnaTransferenciaConSuIngreso()
         Dim stock = Kardex_BL.buscarStock("6000100002", 510)
         Dim parte = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = 510, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D,
             .Fecha = Now, .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100002", .Codigo_UniMed = "01", .Partida = "", .Cantidad = 2}})},
             New Kardex_BE With {.IdAlmacen = 510, .Codigo_Documento = "007", .IdMovimiento = 4, .idalmacen_origen = 1, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now}, Nothing, Nothing, Nothing)
+        Dim antes = Application.OpenForms.Cast(Of Form).ToList()
+        AnularEnMovInternos(CInt(Ejecutar("SELECT idkardex FROM kardex WHERE idkardex_referencia = @k", "@k", parte)), 510)
+        Assert.Contains("El Documento esta vinculado al " & vbCrLf & "PS " & CInt(Ejecutar("SELECT numero_documento FROM kardex WHERE idkardex = @k", "@k", parte)).ToString("000000") & ", no puede ser anulado.",
+                        Application.OpenForms.Cast(Of Form).Except(antes).Where(Function(f) f.Text = "Denegado").Select(Function(f) f.Controls.OfType(Of Label).First().Text))
         AnularEnMovInternos(parte)
         Assert.Equal({"05", CStr(stock)}, {CStr(Ejecutar("SELECT codigo_estado FROM kardex WHERE idkardex_referencia = @k", "@k", parte)), CStr(Kardex_BL.buscarStock("6000100002", 510))})
     End Sub
@@ -427,14 +432,14 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
-    ''' <summary>Mov. Internos' list (its menu row) on ALMACEN PRINCIPAL: Anular [F3] of the parte's row, answered Sí.</summary>
-    Friend Shared Sub AnularEnMovInternos(id As Integer)
+    ''' <summary>Mov. Internos' list (its menu row) on the warehouse (ALMACEN PRINCIPAL unless given): Anular [F3] of the parte's row, answered Sí.</summary>
+    Friend Shared Sub AnularEnMovInternos(id As Integer, Optional almacen As Integer = 1)
         General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
         Using principal As New Principal
             principal.Show()
             Dim lista As ParteMovInternos = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "ParteMovInternos"))
             Terminado(Ctl(lista, "BackgroundWorker1"))
-            Ctl(lista, "cbAlmacen").EditValue = 1
+            Ctl(lista, "cbAlmacen").EditValue = almacen
             Ctl(lista, "btnBuscar").PerformClick()
             Terminado(Ctl(lista, "BackgroundWorker1"))
             Dim tb = DirectCast(Ctl(lista, "GridControl2").DataSource, DataTable)
