@@ -258,10 +258,12 @@ Public Class Documento_Transaccion_BL
         If BE.Detalles IsNot Nothing Then
             For Each d In BE.Detalles
                 s += 1
+                ' Each line keeps its product's unit cost at the sale (the product view's average, as the register's lines get it), which the sales analyses read
                 l.Ejecutar("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, cantidad_regalo, precio_unitario, porcentaje_descuento, " &
-                    "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto, idpedido, idtransaccion_percepcion, porc_percepcion, importe_percepcion, codigo_unimed_sunat, idkardex) VALUES (@id, @s, " &
+                    "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto, idpedido, idtransaccion_percepcion, porc_percepcion, importe_percepcion, codigo_unimed_sunat, idkardex, costo_unitario) VALUES (@id, @s, " &
                     "@Codigo_Producto, @Producto, @Cantidad, @Cantidad_Regalo, @Precio_Unitario, @Porc_Descuento, @Descuento, @Importe_SubTotal, @Importe_Impuesto, @Importe_Total, " &
-                    "COALESCE(@Flag_Inafecto, 'N'), @idpedido, @idtransaccion_percepcion, @Porc_Percepcion, @Importe_Percepcion, @Codigo_UniMed_SUNAT, @idkardex)", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
+                    "COALESCE(@Flag_Inafecto, 'N'), @idpedido, @idtransaccion_percepcion, @Porc_Percepcion, @Importe_Percepcion, @Codigo_UniMed_SUNAT, @idkardex, " &
+                    "COALESCE((SELECT costo_unitario FROM busqueda_producto WHERE codigo_producto = CAST(@Codigo_Producto AS varchar)), 0))", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
             Next
             ' The order's lines invoiced are served: the document points at its order.
             Servir(l, BE.IdTransaccion, 1)

@@ -982,4 +982,36 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Reg. Doc. Ventas: an invoice saved (ZAPATILLA 2, AGUA 4) keeps on each line its product's unit cost at the sale, the average cost the
+    ''' product view gives (it stored 0, so the sales analyses costed it at nothing), and reopened shows it in its Costo column.</summary>
+    <Fact>
+    Public Sub VentaGrabadaGuardaElCostoDeSusLineas()
+        Dim lineas As New Queue(Of (String, Decimal))({("2000100001", 2D), ("3000100001", 4D)})
+        Dim costos = lineas.Select(Function(x) CDec(Ejecutar("SELECT costo_unitario FROM busqueda_producto WHERE codigo_producto = @p", "@p", x.Item1))).ToArray()
+        Dim id As Integer
+        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "001", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each d In Application.OpenForms.OfType(Of Tran_Documento_Venta_No_Registrado).Where(Function(x) x.Visible).ToList()
+                                       Dim linea = lineas.Dequeue()
+                                       Ctl(d, "busGeneral").Codigo = linea.Item1
+                                       Ctl(d, "txtCantidad").EditValue = linea.Item2
+                                       Ctl(d, "btnGrabar").PerformClick()
+                                   Next
+                               End Sub
+            F.Show()
+            Ctl(F, "busCliente").Codigo = "774"
+            Ctl(F, "cboMotivo").EditValue = "01"
+            t.Start()
+            Ctl(F, "btnAgregar").PerformClick()
+            Ctl(F, "btnAgregar").PerformClick()
+            t.Stop()
+            Confirmando(Sub() F.Grabar())
+            id = CInt(Split(CStr(F.Tag), "-")(1))
+        End Using
+        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = id, .Codigo_documento = "001", .Flag_consignacion = "N"}
+            F.Show()
+            Assert.Equal(costos, DirectCast(Ctl(F, "gcDetalle").DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("costo_unitario"))).ToArray())
+        End Using
+    End Sub
+
 End Class
