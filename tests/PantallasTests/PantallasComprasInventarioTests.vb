@@ -401,9 +401,7 @@ Public Class PantallasComprasInventarioTests
     <Fact>
     Public Sub MovInternosAnulaLaSalidaDeUnaTransferenciaConSuIngreso()
         Dim stock = Kardex_BL.buscarStock("6000100002", 510)
-        Dim parte = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = 510, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D,
-            .Fecha = Now, .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100002", .Codigo_UniMed = "01", .Partida = "", .Cantidad = 2}})},
-            New Kardex_BE With {.IdAlmacen = 510, .Codigo_Documento = "007", .IdMovimiento = 4, .idalmacen_origen = 1, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now}, Nothing, Nothing, Nothing)
+        Dim parte = Transferencia(2)
         Dim antes = Application.OpenForms.Cast(Of Form).ToList()
         AnularEnMovInternos(CInt(Ejecutar("SELECT idkardex FROM kardex WHERE idkardex_referencia = @k", "@k", parte)), 510)
         Assert.Contains("El Documento esta vinculado al " & vbCrLf & "PS " & CInt(Ejecutar("SELECT numero_documento FROM kardex WHERE idkardex = @k", "@k", parte)).ToString("000000") & ", no puede ser anulado.",
@@ -416,9 +414,7 @@ Public Class PantallasComprasInventarioTests
     ''' only the live one's exit and entry count, as in Movimientos (200).</summary>
     <Fact>
     Public Sub AnalisisDeMovimientosDejaFueraLaTransferenciaAnulada()
-        Dim partes = {3, 5}.Select(Function(cantidad) Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = 510, .Codigo_Moneda = "01",
-            .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now, .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100002", .Codigo_UniMed = "01", .Partida = "", .Cantidad = cantidad}})},
-            New Kardex_BE With {.IdAlmacen = 510, .Codigo_Documento = "007", .IdMovimiento = 4, .idalmacen_origen = 1, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now}, Nothing, Nothing, Nothing)).ToList()
+        Dim partes = {3, 5}.Select(Function(cantidad) Transferencia(cantidad)).ToList()
         AnularEnMovInternos(partes(0))
         Dim ids = " AND idkardex IN (" & String.Join(",", partes.Concat(partes.Select(Function(k) CInt(Ejecutar("SELECT idkardex FROM kardex WHERE idkardex_referencia = @k", "@k", k))))) & ")"
         Using principal As New Principal
@@ -431,6 +427,13 @@ Public Class PantallasComprasInventarioTests
             Assert.Equal({5D, 5D}, {CDec(lineas.Compute("SUM(salidas)", "idalmacen = 1" & ids)), CDec(lineas.Compute("SUM(ingresos)", "idalmacen = 510" & ids))})
         End Using
     End Sub
+
+    ''' <summary>A transfer of the quantity of 6000100002 from ALMACEN PRINCIPAL to CD TELAS, saved as ParteEdit saves it: its exit's id.</summary>
+    Private Shared Function Transferencia(cantidad As Decimal) As Integer
+        Return Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = 510, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D,
+            .Fecha = Now, .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100002", .Codigo_UniMed = "01", .Partida = "", .Cantidad = cantidad}})},
+            New Kardex_BE With {.IdAlmacen = 510, .Codigo_Documento = "007", .IdMovimiento = 4, .idalmacen_origen = 1, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now}, Nothing, Nothing, Nothing)
+    End Function
 
     ''' <summary>Mov. Internos' list (its menu row) on the warehouse (ALMACEN PRINCIPAL unless given): Anular [F3] of the parte's row, answered Sí.</summary>
     Friend Shared Sub AnularEnMovInternos(id As Integer, Optional almacen As Integer = 1)
