@@ -170,13 +170,21 @@ INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, a
 INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, abreviado, flag_predeterminado, flag_requiere_factura, idmovimiento, codigo_documento_almacen) VALUES
     ('003', '01', 'ANULACION DE LA OPERACION', 'ANU', 'S', 'S', 9, '007'), ('003', '07', 'DEVOLUCION POR ITEM', 'DEV', 'N', 'S', 9, '007'),
     ('069', '01', 'ANULACION DE LA OPERACION', 'ANU', 'S', 'S', 9, '007'), ('069', '07', 'DEVOLUCION POR ITEM', 'DEV', 'N', 'S', 9, '007');
+-- A debit note (004, and 070 as 069 is to 003) charges more on the invoice it refers to (Reg. Doc. Ventas copies its lines): its motives move no goods (FLAG_DESCUENTO).
+INSERT INTO mb_demo.documento (codigo_documento, documento, abreviado, dh, codigo_tributario, flag_venta, flag_compra, flag_almacen, flag_serie, flag_notacredito, flag_notadebito,
+    flag_fact_electronica, flag_pos) VALUES
+    ('004', 'NOTA DE DEBITO', 'ND', 'D', '08', 'S', 'S', 'N', 'S', 'N', 'S', 'S', 'S'), ('070', 'NOTA DE DEBITO ELECTRONICA', 'NDE', 'D', '08', 'S', 'N', 'N', 'S', 'N', 'S', 'S', 'S');
+INSERT INTO mb_demo.documento_motivo (codigo_documento, codigo_motivo, motivo, abreviado, flag_predeterminado, flag_requiere_factura, flag_descuento) VALUES
+    ('004', '01', 'INTERESES POR MORA', 'INT', 'S', 'S', 'S'), ('004', '02', 'AUMENTO EN EL VALOR', 'AUM', 'N', 'S', 'S'), ('004', '03', 'PENALIDADES / OTROS CONCEPTOS', 'PEN', 'N', 'S', 'S'),
+    ('070', '01', 'INTERESES POR MORA', 'INT', 'S', 'S', 'S'), ('070', '02', 'AUMENTO EN EL VALOR', 'AUM', 'N', 'S', 'S'), ('070', '03', 'PENALIDADES / OTROS CONCEPTOS', 'PEN', 'N', 'S', 'S');
 
 INSERT INTO mb_demo.documento_serie (codigo_documento, numero_serie, serie, idsucursal, idempresa, numero_actual, numero_items, abreviado, flag_predeterminado, tipo_impresion) VALUES
     ('001', 1, 'F001', 1, 1, 0, 30, 'FAC', 'S', 'A4'), ('002', 1, 'B001', 1, 1, 0, 30, 'BOL', 'S', 'A4'),
     ('005', 1, 'T001', 1, 1, 120, 30, 'GR', 'S', 'A4'), ('003', 1, 'F001', 1, 1, 0, 30, 'NC', 'S', 'A4'),
     ('033', 1, '001', 1, 1, 0, 30, 'GI', 'S', 'A4'), ('040', 1, 'P001', 1, 1, 0, 30, 'PER', 'S', 'A4'),
     ('067', 3, 'F003', 1, 1, 0, 30, 'FVE', 'S', 'TICKET'), ('068', 3, 'B003', 1, 1, 0, 30, 'BVE', 'S', 'TICKET'), ('069', 1, 'FC01', 1, 1, 0, 30, 'NCE', 'S', 'TICKET'),
-    ('069', 2, 'BC02', 1, 1, 0, 30, 'NCE', 'N', 'TICKET');
+    ('069', 2, 'BC02', 1, 1, 0, 30, 'NCE', 'N', 'TICKET'), ('004', 1, 'F001', 1, 1, 0, 30, 'ND', 'S', 'A4'), ('070', 1, 'FD01', 1, 1, 0, 30, 'NDE', 'S', 'TICKET'),
+    ('070', 2, 'BD02', 1, 1, 0, 30, 'NDE', 'N', 'TICKET');
 
 INSERT INTO mb_demo.moneda (codigo_moneda, moneda, abreviado, moneda_reporte) VALUES ('01', 'SOLES', 'S/', 'SOLES'), ('02', 'DOLARES AMERICANOS', 'US$', 'DOLARES');
 

@@ -113,7 +113,7 @@ SELECT 1, 'DOCUMENTO DE VENTA', $$<?xml version="1.0" encoding="utf-8"?>
 </XtraReport>$$, 'S'
 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 1 AND plantilla = 'DOCUMENTO DE VENTA');
 UPDATE mb_demo.documento_serie SET idplantilla = (SELECT MIN(idplantilla) FROM mb_demo.plantilla WHERE idtipo = 1 AND plantilla = 'DOCUMENTO DE VENTA')
-WHERE codigo_documento IN ('001', '002', '003') AND idplantilla = 0;
+WHERE codigo_documento IN ('001', '002', '003', '004') AND idplantilla = 0;
 -- The template that the seeded guide series prints through (RPTGuiaRemision's layout): the mass printing (195) and the
 -- Parte de Salida's guide write the series' archivo to a file and load it, and print nothing for a series without one.
 INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)

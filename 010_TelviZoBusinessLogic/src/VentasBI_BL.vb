@@ -1,6 +1,7 @@
 ''' <summary>Sales analyses (pivot screens DM*): every line sold of a product (a letter's lines hold none), with its product's brand (g), category (f), line (h), season (x) and
 ''' branch (d, j) at hand, so that the screens' given filter texts apply; credit notes count negative (factor -1 on their quantities and
-''' cost; their amounts negative whichever way they are stored: the register's negative, Reg. Doc. Ventas' positive).</summary>
+''' cost; their amounts negative whichever way they are stored: the register's negative, Reg. Doc. Ventas' positive); a debit note (documento.flag_notadebito)
+''' counts its amount only, its lines' units and cost (its invoice's, which moved the goods) at 0.</summary>
 Public Class VentasBI_BL
 
     ''' <summary>The sign that makes a credit note's line amount negative (a positive one times -1), and the rate that gives a dollar document's amount in soles.</summary>
@@ -12,12 +13,12 @@ Public Class VentasBI_BL
         "c.flag_notacredito, c.idpersona, COALESCE(pe.persona, c.nombre) AS persona, pe.numero_identidad, pe.email1, pe.telefono, pe.direccion, pe.distrito, c.idvendedor, " &
         "l.secuencia, l.codigo_producto, COALESCE(p.producto, l.producto) AS producto, p.codigo_padre, p.codigo_marca, p.codigo_categoria AS idcategoria, p.codigo_linea AS idlinea, " &
         "p.sublinea, p.coleccion, p.color, p.talla, p.origen, p.codigo_unimed AS unidad_medida, p.codigotemporada, p.codigo_barras, " &
-        "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS factor, l.cantidad * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS cantidad, l.precio_unitario * CASE WHEN c.codigo_moneda = '02' THEN c.tipo_cambio ELSE 1 END AS precio_unitario, " &
+        "CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS factor, l.cantidad * CASE WHEN c.flag_notacredito = 'S' THEN -1 WHEN dn.flag_notadebito = 'S' THEN 0 ELSE 1 END AS cantidad, l.precio_unitario * CASE WHEN c.codigo_moneda = '02' THEN c.tipo_cambio ELSE 1 END AS precio_unitario, " &
         "l.porcentaje_descuento AS porc_descuento, " & Nota & "l.importe_descuento AS importe_descuento, " & Nota & "l.importe_subtotal AS importe_subtotal, " &
         Nota & "l.importe_impuesto AS importe_impuesto, " & Nota & "l.importe_total AS importe_total, " &
-        "l.costo_unitario, l.cantidad * l.costo_unitario * CASE WHEN c.flag_notacredito = 'S' THEN -1 ELSE 1 END AS costo_venta FROM detalle_documento l " &
+        "l.costo_unitario, l.cantidad * l.costo_unitario * CASE WHEN c.flag_notacredito = 'S' THEN -1 WHEN dn.flag_notadebito = 'S' THEN 0 ELSE 1 END AS costo_venta FROM detalle_documento l " &
         "INNER JOIN cabecera_documento c ON c.idtransaccion = l.idtransaccion LEFT JOIN producto p ON p.codigo_producto = l.codigo_producto " &
-        "LEFT JOIN persona pe ON pe.idpersona = c.idpersona WHERE c.codigo_estado <> '05' AND l.codigo_producto <> '' AND c.fecha_documento >= @d AND c.fecha_documento < @h) a " &
+        "LEFT JOIN persona pe ON pe.idpersona = c.idpersona LEFT JOIN documento dn ON dn.codigo_documento = c.codigo_documento WHERE c.codigo_estado <> '05' AND l.codigo_producto <> '' AND c.fecha_documento >= @d AND c.fecha_documento < @h) a " &
         "LEFT JOIN marca g ON g.codigo_marca = a.codigo_marca LEFT JOIN familia_categoria f ON f.idcategoria = a.idcategoria " &
         "LEFT JOIN familia_linea h ON h.idcategoria = a.idcategoria AND h.idlinea = a.idlinea LEFT JOIN (SELECT codigotemporada AS iditem, temporada AS item FROM temporada) x " &
         "ON x.iditem = a.codigotemporada LEFT JOIN m_sucursales d ON d.idsucursal = a.idsucursal LEFT JOIN m_sucursales j ON j.idsucursal = a.idsucursal " &

@@ -16,9 +16,9 @@ Public Class PantallasFinanzasTests
                                            Optional moneda As String = "01", Optional guia As Integer = 0, Optional numero As Integer = 0,
                                            Optional producto As String = "1000100001") As Documento_Transaccion_BE
         Dim doc As New Documento_Transaccion_BE With {.Codigo_Documento = documento, .Numero_Serie = 1, .Numero_Documento = numero, .Fecha_Documento = Today, .Fecha_Vencimiento = Today.AddDays(30),
-            .IdPersona = persona, .Codigo_Moneda = moneda, .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe, .Importe_IGV = igv, .Importe_SubTotal = importe - igv,
+            .IdPersona = persona, .Tipo_Persona = 1, .Codigo_Moneda = moneda, .Tipo_Cambio = 3.75D, .Codigo_ForPag = "003", .IdVendedor = 1, .Importe_Total = importe, .Importe_IGV = igv, .Importe_SubTotal = importe - igv,
             .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE)({New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = producto, .Cantidad = 1,
-            .Precio_Unitario = importe, .Importe_Total = importe, .idkardex = guia}})}
+            .Precio_Unitario = importe, .Importe_Total = importe, .idkardex = guia, .Codigo_UniMed_SUNAT = "NIU"}})}
         Documento_Transaccion_BL.Nuevo(doc, Nothing, Nothing, Nothing, Nothing, Nothing)
         Return doc
     End Function
@@ -1012,6 +1012,33 @@ Public Class PantallasFinanzasTests
             F.Show()
             Assert.Equal(costos, DirectCast(Ctl(F, "gcDetalle").DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("costo_unitario"))).ToArray())
         End Using
+    End Sub
+
+    ''' <summary>Reg. Doc. Ventas: a debit note (004) for TORTEVEX against one of its invoices (118.00): Doc. Ref. lists the invoice, the lines come
+    ''' from it, the amount is edited (50.00) and the motive takes no goods; it saves (its SUNAT reason answered) and raises the customer's
+    ''' balance by its total.</summary>
+    <Fact>
+    Public Sub NotaDeDebitoSumaAlSaldoDelCliente()
+        Dim factura = VentaAlCredito(118D, persona:=774), id As Integer
+        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each m In Application.OpenForms.OfType(Of Motivo_Anulacion).ToList()
+                                       Ctl(m, "cbMotivoAnulacion").EditValue = "02"
+                                       m.Grabar()
+                                   Next
+                               End Sub
+            F.Show()
+            Ctl(F, "busDocumento").Codigo = "004"
+            Ctl(F, "busCliente").Codigo = "774"
+            Ctl(F, "cboMotivo").EditValue = "02"
+            Ctl(F, "busDocRef").Codigo = CStr(factura.IdTransaccion)
+            DirectCast(Ctl(F, "gcDetalle").DataSource, DataTable).Rows(0)("precio_unitario") = 50D
+            t.Start()
+            Confirmando(Sub() F.Grabar())
+            id = CInt(Split(CStr(F.Tag), "-")(1))
+        End Using
+        Dim filas = Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idpersona = 774 AND a.idtransaccion IN (" & factura.IdTransaccion & ", " & id & ")")
+        Assert.Equal(118D + 50D, filas.Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("saldo"))))
     End Sub
 
 End Class
