@@ -213,7 +213,12 @@ INSERT INTO mb_demo.tipo_identidad (tipo_identidad, identidad, abreviado, flag_v
 INSERT INTO mb_demo.tipo_persona (tipo_persona, descripcion) VALUES (1, 'CLIENTE'), (2, 'PROVEEDOR'), (3, 'TRABAJADOR'), (5, 'TERCERO');
 INSERT INTO mb_demo.tipo_cuenta (tipo_cuenta, descripcion) VALUES ('01', 'AHORROS'), ('02', 'CORRIENTE'), ('03', 'CTS'), ('04', 'DETRACCIONES');
 INSERT INTO mb_demo.tipo_calculo (codigo, descripcion) VALUES ('1', 'POR IMPUESTO'), ('2', 'POR IMPORTE'), ('3', 'POR CANTIDAD Y PRECIO');
-INSERT INTO mb_demo.tipo_plantilla (idtipo, tipo_plantilla) VALUES (1, 'DOCUMENTOS DE VENTA'), (2, 'DOCUMENTOS DE ALMACEN'), (3, 'CORREO');
+-- The kinds of layout that Plantillas (413, Man_Plantilla_Edit) makes, each from its report class, by the number that its print reads (ePlantilla).
+INSERT INTO mb_demo.tipo_plantilla (idtipo, tipo_plantilla) VALUES (1, 'DOCUMENTOS DE VENTA'), (2, 'COMPROBANTE DE RETENCION'), (3, 'CHEQUE'),
+    (51, 'LETRAS POR COBRAR'), (5003, 'SOLICITUD DE COMPRA'), (5009, 'ORDEN DE COMPRA'), (5010, 'PROFORMA'), (5011, 'CUADRO COMPARATIVO'),
+    (5013, 'REQUERIMIENTOS'), (5014, 'ANALISIS DE VENTAS'), (5015, 'CONSUMO POR PARTIDAS'), (5016, 'DETALLE DE MOVIMIENTOS'),
+    (5017, 'RANKING DE PRODUCTOS'), (5018, 'RANKING DE PROVEEDORES'), (5020, 'BIND CARD VALORIZADO'), (5021, 'BIND CARD'),
+    (5022, 'KARDEX POR ALMACEN VALORIZADO'), (5025, 'PERCEPCION'), (5026, 'PEDIDO'), (5035, 'ROTULO'), (5036, 'CHECKLIST DE TRANSFERENCIA');
 INSERT INTO mb_demo.gestor_correos (idgestor, gestor, email) VALUES (1, 'SISTEMA', 'sistema@localhost');
 
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES

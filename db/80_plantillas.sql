@@ -159,8 +159,9 @@ WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 2 AND plantilla
 UPDATE mb_demo.documento_serie SET idplantilla = (SELECT MIN(idplantilla) FROM mb_demo.plantilla WHERE idtipo = 2 AND plantilla = 'GUIA DE REMISION')
 WHERE codigo_documento = '005' AND idplantilla = 0;
 -- The templates that a parte (documents 007, 008, 040) prints through, by the type that ParteEdit (Parte 5071, Logistica 5037,
--- ParteCosto 5068, LogisticaCosto 5069) and ParteEditMovInternos (ParteConDetalleSinCosto 5076, ParteSinDetalleSinCosto 5038,
--- ParteConDetalleCosto 5073, ParteSinDetalleCosto 5074) ask of Plantilla_BL.Lista_CB for Cantidades and Costos; they bind the
+-- ParteCosto 5068, LogisticaCosto 5069; under credential 111 Parte_Logistica 5070, Parte_LogisticaCosto 5067) and ParteEditMovInternos
+-- (ParteConDetalleSinCosto 5076, ParteSinDetalleSinCosto 5038, ParteConDetalleCosto 5073, ParteSinDetalleCosto 5074; under PELRIREN
+-- ParteSinDetalleSinStockKIPUPERU 5075, ParteSinDetalleKIPUPERU 5072) ask of Plantilla_BL.Lista_CB for Cantidades and Costos; they bind the
 -- columns of Rpt_Logistica_BL.Listar_Parte, whose last row carries the summary that the footer reads.
 INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
 SELECT t.idtipo, 'PARTE', replace(replace(replace($$<?xml version="1.0" encoding="utf-8"?>
@@ -218,7 +219,8 @@ FROM (SELECT c.idtipo, CASE WHEN c.costos THEN ' (costos)' ELSE '' END AS titulo
       <Binding Property="Text" Member="importe_total_soles" Format="{0:n2}" Parameter="" />
     </Control>
   </Control>$$ ELSE '' END AS pie
-      FROM (VALUES (5071, false), (5037, false), (5076, false), (5038, false), (5068, true), (5069, true), (5073, true), (5074, true)) c(idtipo, costos)) t
+      FROM (VALUES (5071, false), (5037, false), (5076, false), (5038, false), (5068, true), (5069, true), (5073, true), (5074, true),
+                   (5070, false), (5075, false), (5067, true), (5072, true)) c(idtipo, costos)) t
 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla p WHERE p.idtipo = t.idtipo);
 -- The template that a consignment (ConsignacionEdit, from Partes de Salida 36) prints through (Salida_por_Consignacion 5028): it binds
 -- the columns of Rpt_Logistica_BL.Listar_Parte that its Imprimir fills.
@@ -264,3 +266,111 @@ SELECT 5028, 'SALIDA POR CONSIGNACION', $$<?xml version="1.0" encoding="utf-8"?>
   </Control>
 </XtraReport>$$, 'S'
 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 5028);
+-- The template that a guide prints through in print mode 3, by colour and size (Guia_Remision_por_Color_y_Talla 5008): Impresión
+-- Masiva Documentos (195) and a parte's guide (ParteEdit) load it onto RPTGuiaRemision and bind its pivot grid (XrPivotGrid1, which
+-- takes the report's own fields: model and colour by size) to the lines of Kardex_BL.listaGuiaRemision that they fill.
+INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
+SELECT 5008, 'GUIA DE REMISION POR COLOR Y TALLA', $$<?xml version="1.0" encoding="utf-8"?>
+<XtraReport DataMember="" Landscape="false" DisplayName="Guía de remisión por color y talla">
+  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="160">
+    <Control Type="XRLabel" Name="lbTitulo" Text="Guía de remisión" Visible="true" X="0" Y="0" Width="650" Height="20" />
+    <Control Type="XRLabel" Name="lb_numero_guia" Text="" Visible="true" X="0" Y="20" Width="650" Height="20">
+      <Binding Property="Text" Member="numero_guia" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_fecha_emision" Text="" Visible="true" X="0" Y="40" Width="650" Height="20">
+      <Binding Property="Text" Member="fecha_emision" Format="{0:dd/MM/yyyy}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_destinatario" Text="" Visible="true" X="0" Y="60" Width="650" Height="20">
+      <Binding Property="Text" Member="destinatario" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_motivo_traslado" Text="" Visible="true" X="0" Y="80" Width="650" Height="20">
+      <Binding Property="Text" Member="motivo_traslado" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_ruc" Text="" Visible="true" X="0" Y="100" Width="650" Height="20">
+      <Binding Property="Text" Member="ruc" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_direccion_salida" Text="" Visible="true" X="0" Y="120" Width="650" Height="20">
+      <Binding Property="Text" Member="direccion_salida" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_direccion_entrega" Text="" Visible="true" X="0" Y="140" Width="650" Height="20">
+      <Binding Property="Text" Member="direccion_entrega" Format="" Parameter="" />
+    </Control>
+  </Control>
+  <Control Type="DetailBand" Name="Detail" Text="" Visible="true" X="0" Y="0" Width="0" Height="20">
+    <Control Type="XRLabel" Name="lb_codigo_producto" Text="" Visible="true" X="0" Y="0" Width="150" Height="20">
+      <Binding Property="Text" Member="codigo_producto" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_descripcion" Text="" Visible="true" X="150" Y="0" Width="400" Height="20">
+      <Binding Property="Text" Member="descripcion" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_cantidad" Text="" Visible="true" X="550" Y="0" Width="100" Height="20">
+      <Binding Property="Text" Member="cantidad" Format="" Parameter="" />
+    </Control>
+  </Control>
+  <Control Type="ReportFooterBand" Name="ReportFooter" Text="" Visible="true" X="0" Y="0" Width="0" Height="20">
+    <Control Type="XRPivotGrid" Name="XrPivotGrid1" Text="" Visible="true" X="0" Y="0" Width="650" Height="20" />
+  </Control>
+</XtraReport>$$, 'S'
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 5008);
+-- The template that a foreign purchase order (Órdenes de Compra 156, Exterior) prints through (Orden_Compra_Internacional 5063; a
+-- local one reads Orden_Compra 5009, which Plantillas makes): it binds the columns of Rpt_Logistica_BL.Listar_Orden_Compra that
+-- Tran_Orden_Compra_Edit's Imprimir fills onto RptOrdenCompra.
+INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
+SELECT 5063, 'ORDEN DE COMPRA EXTERIOR', $$<?xml version="1.0" encoding="utf-8"?>
+<XtraReport DataMember="" Landscape="false" DisplayName="Orden de compra">
+  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="120">
+    <Control Type="XRLabel" Name="lb_documento" Text="" Visible="true" X="0" Y="0" Width="650" Height="20">
+      <Expression Event="BeforePrint" Property="Text" Value="'Orden de compra Nro: ' + [documento]" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_fecha" Text="" Visible="true" X="0" Y="20" Width="650" Height="20">
+      <Binding Property="Text" Member="fecha" Format="{0:dd/MM/yyyy}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_proveedor" Text="" Visible="true" X="0" Y="40" Width="650" Height="20">
+      <Binding Property="Text" Member="proveedor" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_proveedor_direccion" Text="" Visible="true" X="0" Y="60" Width="650" Height="20">
+      <Binding Property="Text" Member="proveedor_direccion" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_forma_pago" Text="" Visible="true" X="0" Y="80" Width="650" Height="20">
+      <Binding Property="Text" Member="forma_pago" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_moneda_oc" Text="" Visible="true" X="0" Y="100" Width="650" Height="20">
+      <Binding Property="Text" Member="moneda_oc" Format="" Parameter="" />
+    </Control>
+  </Control>
+  <Control Type="DetailBand" Name="Detail" Text="" Visible="true" X="0" Y="0" Width="0" Height="20">
+    <Control Type="XRLabel" Name="lb_codigo_producto" Text="" Visible="true" X="0" Y="0" Width="100" Height="20">
+      <Binding Property="Text" Member="codigo_producto" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_producto" Text="" Visible="true" X="100" Y="0" Width="250" Height="20">
+      <Binding Property="Text" Member="producto" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_cantidad" Text="" Visible="true" X="350" Y="0" Width="60" Height="20">
+      <Binding Property="Text" Member="cantidad" Format="{0:n2}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_um" Text="" Visible="true" X="410" Y="0" Width="50" Height="20">
+      <Binding Property="Text" Member="um" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_precio_unitario" Text="" Visible="true" X="460" Y="0" Width="90" Height="20">
+      <Binding Property="Text" Member="precio_unitario" Format="{0:n2}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_det_importe_total" Text="" Visible="true" X="550" Y="0" Width="100" Height="20">
+      <Binding Property="Text" Member="det_importe_total" Format="{0:n2}" Parameter="" />
+    </Control>
+  </Control>
+  <Control Type="ReportFooterBand" Name="ReportFooter" Text="" Visible="true" X="0" Y="0" Width="0" Height="60">
+    <Control Type="XRLabel" Name="" Text="Subtotal:" Visible="true" X="350" Y="0" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_cab_importe_subtotal" Text="" Visible="true" X="550" Y="0" Width="100" Height="20">
+      <Binding Property="Text" Member="cab_importe_subtotal" Format="{0:n2}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Impuesto:" Visible="true" X="350" Y="20" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_cab_importe_impuesto" Text="" Visible="true" X="550" Y="20" Width="100" Height="20">
+      <Binding Property="Text" Member="cab_importe_impuesto" Format="{0:n2}" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="" Text="Total:" Visible="true" X="350" Y="40" Width="200" Height="20" />
+    <Control Type="XRLabel" Name="lb_cab_importe_total" Text="" Visible="true" X="550" Y="40" Width="100" Height="20">
+      <Binding Property="Text" Member="cab_importe_total" Format="{0:n2}" Parameter="" />
+    </Control>
+  </Control>
+</XtraReport>$$, 'S'
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 5063);

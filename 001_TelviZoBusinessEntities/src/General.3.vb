@@ -1349,15 +1349,16 @@ Partial Public Module General
 
 
         ''' <summary>
-        ''' Plantillas que el codigo usa y que no tenian numero: continuan desde 5037.
+        ''' Plantillas que el codigo usa y que no tenian numero: continuan desde 5037; las que nombran un reporte ya
+        ''' numerado arriba (el editor de plantillas las usa) toman su numero, el que lee la impresion.
         ''' </summary>
         Logistica = 5037
         ParteSinDetalleSinCosto = 5038
-        retencion = 5039
-        Letra_x_Cobrar = 5040
+        retencion = Comprobante_Retencion
+        Letra_x_Cobrar = Letras_x_Cobrar
         Parte_Trabajo = 5041
         Parte_Trabajo_Cantidad = 5042
-        Solicitud_Compra = 5043
+        Solicitud_Compra = Solicitud
         Parte_Trabajo_Costo = 5044
         Parte_Entrada_Salida = 5045
         Parte_Diario_Cantidad_y_Precio = 5046
@@ -1365,22 +1366,22 @@ Partial Public Module General
         Letra_x_Pagar = 5048
         ordendeCompraPotencial = 5049
         DocumentoKardex = 5050
-        Requerimiento_Kardex = 5051
-        consumo_de_Partidas = 5052
-        detalle_de_movimientos = 5053
-        rankingProductos = 5054
-        rankingProveedores = 5055
-        bindCardStockNegativo = 5056
-        bindCardDosPNP = 5057
-        kardexAlmacen = 5058
+        Requerimiento_Kardex = Requerimientos
+        consumo_de_Partidas = Consumo_por_Partidas
+        detalle_de_movimientos = Detalle_Movimientos
+        rankingProductos = Ranking_Productos_Compras
+        rankingProveedores = Ranking_Proveedores_Compras
+        bindCardStockNegativo = Bind_Card_Valorizado
+        bindCardDosPNP = Bind_Card
+        kardexAlmacen = Kardex_por_Almacén_Valorizado
         Parte_Trabajo_Cantidad_Huancayo = 5059
         Consumo = 5060
         Anterior_x_Cobrar = 5061
-        CheckList = 5062
+        CheckList = CheckListTransferencia
         Orden_Compra_Internacional = 5063
         factura_electronica_peru = 5064
         boleta_electronica_peru = 5065
-        Imprimir_Rotulo = 5066
+        Imprimir_Rotulo = Rotulo
         Parte_LogisticaCosto = 5067
         ParteCosto = 5068
         LogisticaCosto = 5069

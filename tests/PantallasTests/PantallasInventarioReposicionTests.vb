@@ -45,6 +45,39 @@ Public Class PantallasInventarioReposicionTests
         End Using
     End Sub
 
+    ''' <summary>Plantillas (413) offers the Kardex's kind by its name; the layout that Nuevo opens (RPTKardexAlmacen's) and Grabar saves is the one
+    ''' that KardexAlmacen (233)'s Imprimir previews with its rows (issue 185: it was saved under 5058, and 233 reads 5022).</summary>
+    <Fact>
+    Public Sub PlantillaDelKardexEsLaQueImprimeElKardex()
+        Dim p = Producto(Now.AddMinutes(-1))
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Try
+            Using lista As New Man_Plantilla
+                lista.Show()
+                Dim tipos = CType(Ctl(lista, "cbPlantilla").Properties.DataSource, DataTable)
+                Ctl(lista, "cbPlantilla").EditValue = tipos.Select("plantilla = 'KARDEX POR ALMACEN VALORIZADO'").Single()("idplantilla")
+                lista.Nuevo()
+                Dim pantalla = Application.OpenForms.OfType(Of Man_Plantilla_Edit).Single()
+                Ctl(pantalla, "XrDesignPanel1").Report.DisplayName = "KARDEX T185"   ' renamed in the designer: the preview's title names the layout loaded
+                Ctl(pantalla, "txtPlantilla").EditValue = "KARDEX T185"
+                pantalla.Grabar()
+            End Using
+            Using pantalla As New KardexAlmacen
+                pantalla.Show()
+                Ctl(pantalla, "cbAlmacen").EditValue = 1
+                Ctl(pantalla, "busProducto").Codigo = p
+                pantalla.actualizar_inicio()
+                pantalla.actualizar_fin()
+                pantalla.imprimir()
+                Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(v) v.Text = "KARDEX T185")
+                Assert.Contains(p, vista.Controls.OfType(Of TextBox).Single().Text)
+                vista.Close()
+            End Using
+        Finally
+            Ejecutar("DELETE FROM plantilla WHERE plantilla = 'KARDEX T185'")
+        End Try
+    End Sub
+
     ''' <summary>The picker of a warehouse document shows the unit cost of the product's last costed line there, in soles and dollars.</summary>
     <Fact>
     Public Sub SelectorDeProductosMuestraElUltimoCostoUnitario()
