@@ -132,7 +132,7 @@ Public Class ConsultasStock_BL
             "SUM(CASE WHEN " & per & " AND k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END) AS entradas, SUM(CASE WHEN " & per & " AND k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END) AS salidas, " &
             "SUM(" & Signo & ") AS stock_final, " & CostoProm & " AS costo_unitario, SUM(CASE WHEN " & ini & " THEN " & Valor & " ELSE 0 END) AS costo_inicial, " &
             "SUM(CASE WHEN " & per & " AND k.tipo_movimiento = 'E' THEN d.costo_movimiento ELSE 0 END) AS costo_entrada, " &
-            "SUM(CASE WHEN " & per & " AND k.tipo_movimiento = 'S' THEN d.costo_movimiento ELSE 0 END) AS costo_salida, SUM(" & Valor & ") AS costo_final, " &
+            "SUM(CASE WHEN " & per & " AND k.tipo_movimiento = 'S' THEN d.costo_movimiento ELSE 0 END) AS costo_salida, " &
             "SUM(" & Valor & ") AS costo_total FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
             "WHERE k.codigo_estado <> '05' AND k.fecha < @h AND (@a = 0 OR k.idalmacen = @a)" & Criterios(Codigo_Categoria, Codigo_Linea, Codigo_Marca, Filtro, TipoBusqueda) &
             " GROUP BY d.codigo_producto, " & ProdGrupo & " ORDER BY p.producto", "@a", Kardex_BL.Id(IdAlmacen), "@d", Kardex_BL.Fecha(Desde, Desde0).Date,

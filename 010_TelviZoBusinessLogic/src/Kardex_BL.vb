@@ -9,13 +9,17 @@ Public Class Kardex_BL
     Friend Const Cabecera As String = "SELECT a.idkardex, a.idempresa, a.idalmacen, al.almacen, a.codigo_documento, a.numero_serie, a.numero_documento, " &
         "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, a.fecha, a.fecha_traslado, a.idmovimiento, " &
         "m.movimiento_almacen, a.tipo_movimiento, a.tipo_persona, a.idpersona, a.nombre, COALESCE(NULLIF(a.nombre, ''), (SELECT pp.persona FROM persona pp WHERE pp.idpersona = a.idpersona)) AS persona, a.codigo_moneda, (SELECT mo.abreviado FROM moneda mo WHERE mo.codigo_moneda = a.codigo_moneda) AS mon, a.tipo_cambio_almacen, a.idalmacen_origen, a.idalmacen_destino, " &
+        "ao.almacen AS almacen_origen, ad.almacen AS almacen_destino2, kd.documento_destino, ko.documento_origen, ko.documento_origen AS doc_origen, " &
         "a.idkardex_referencia, COALESCE(a.idkardex_origen, 0) AS idkardex_origen, COALESCE(a.idkardex_destino, 0) AS idkardex_destino, a.idkardex_consignacion, a.idtransaccion, a.idrequerimiento, a.idorden, a.idreposicion, a.iddistribucion, " &
         "a.idvendedor, a.codigo_forpag, a.flag_precio_imponible, a.codigo_transportista, a.direccion_entrega, a.codigo_documento_factura, a.numero_documento_factura, " &
         "(SELECT dr.documento FROM documento dr WHERE dr.codigo_documento = a.codigo_documento_factura) AS documento_referencia, a.flag_recepcionado, a.obs_recepcionado, " &
         "a.flag_consignacion, a.flag_impreso, a.folio, a.glosa, a.codigo_estado, e.estado, a.idvoucher, a.usuario_creador, a.idauditoria, " &
         "dk.cantidad, dk.cantidad_facturada, dk.flag_facturado, dk.flag_facturado AS flag_facturacion " &
         "FROM kardex a LEFT JOIN almacen al ON al.idalmacen = a.idalmacen LEFT JOIN almacen_movimiento m ON m.idmovimiento = a.idmovimiento " &
-        "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado CROSS JOIN LATERAL (" & Totales & ") dk WHERE 1 = 1"
+        "LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado LEFT JOIN almacen ao ON ao.idalmacen = a.idalmacen_origen LEFT JOIN almacen ad ON ad.idalmacen = a.idalmacen_destino " &
+        "LEFT JOIN LATERAL (SELECT CAST(x.numero_serie AS varchar(10)) || '-' || CAST(x.numero_documento AS varchar(20)) AS documento_destino FROM kardex x WHERE x.idkardex = a.idkardex_destino) kd ON TRUE " &
+        "LEFT JOIN LATERAL (SELECT CAST(x.numero_serie AS varchar(10)) || '-' || CAST(x.numero_documento AS varchar(20)) AS documento_origen FROM kardex x " &
+        "WHERE x.idkardex = COALESCE(a.idkardex_origen, a.idkardex_referencia)) ko ON TRUE CROSS JOIN LATERAL (" & Totales & ") dk WHERE 1 = 1"
 
     ''' <summary>The document's lines read once: their quantities, invoiced quantities, and whether it is invoiced (S when any line is).</summary>
     Private Const Totales As String = "SELECT SUM(x.cantidad) AS cantidad, SUM(x.cantidad_facturada) AS cantidad_facturada, " &
@@ -537,10 +541,9 @@ Public Class Kardex_BL
         l.Ejecutar("DELETE FROM detalle_kardex_movimiento WHERE idtransaccion_referencia = @id", "@id", IdTransaccion)
     End Sub
 
+    ''' <summary>The guide's labels: one row per line, with its product, parent code (codigo_padre), quantity and the guide's fecha; Filtro is given SQL (aliases k, d).</summary>
     Public Shared Function Listar_Rotulo(ByVal IdKardex As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla("SELECT a.idkardex, a.nombre, a.direccion_entrega, CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS documento, " &
-                           "al.almacen, (SELECT SUM(d.cantidad) FROM detalle_kardex d WHERE d.idkardex = a.idkardex) AS cantidad FROM kardex a LEFT JOIN almacen al ON al.idalmacen = a.idalmacen " &
-                           "WHERE a.idkardex = @k" & Datos.Filtro(Filtro), "@k", Id(IdKardex))
+        Return Datos.Tabla(Detalle & " AND d.idkardex = @k" & Datos.Filtro(Filtro) & " ORDER BY d.secuencia", "@k", Id(IdKardex))
     End Function
 
     ''' <summary>Samples (consignment exits) sent to a customer in the dates.</summary>

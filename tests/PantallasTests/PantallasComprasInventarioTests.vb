@@ -428,6 +428,20 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
+    ''' <summary>Bind Card (179, its menu row), Buscar on ALMACEN PRINCIPAL: its list shows the warehouse's products (the screen adds costo_final itself).</summary>
+    <Fact>
+    Public Sub BindCardListaLosProductosDelAlmacen()
+        Using principal As New Principal
+            principal.Show()
+            Dim bind As BindCard = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "BindCard"))
+            Ctl(bind, "cbAlmacen").EditValue = 1
+            Ctl(bind, "btnBuscar").PerformClick()
+            Terminado(Ctl(bind, "BackgroundWorker1"))
+            Dim tb = DirectCast(Ctl(bind, "GridControl1").DataSource, DataTable)
+            Assert.Contains("3000100001", tb.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codigo_producto"))))
+        End Using
+    End Sub
+
     ''' <summary>A transfer of the quantity of 6000100002 from ALMACEN PRINCIPAL to CD TELAS, saved as ParteEdit saves it: its exit's id.</summary>
     Private Shared Function Transferencia(cantidad As Decimal) As Integer
         Return Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = 510, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D,
