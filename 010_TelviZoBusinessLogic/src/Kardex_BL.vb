@@ -119,17 +119,20 @@ Public Class Kardex_BL
         Return If(BE.Codigo_Documento = "007" OrElse BE.Codigo_Documento = "040" OrElse BE.Codigo_Documento = "035", "E", "S")
     End Function
 
-    ''' <summary>Writes the document and its lines in the lote; numbers it when it has no number (a guide from its series, others from the warehouse's counter).</summary>
+    ''' <summary>Writes the document and its lines in the lote; numbers it when it has no number (a guide from its series, others from the warehouse's counter); a parte (007, 008) with a number moves the counter on to it.</summary>
     Friend Shared Function Grabar(l As Datos.Lote, BE As Kardex_BE, Optional Auditar As Boolean = True) As Integer
         BE.Tipo_movimiento = Tipo(l, BE)
         ' A guide takes its series' next number, the one its screen proposed.
         If BE.Numero_Documento = 0 AndAlso BE.Codigo_Documento = "005" Then
             BE.Numero_Documento = Documento_Serie_BL.Siguiente(l, "005", BE.Numero_Serie)
         End If
+        Dim col = If(BE.Tipo_movimiento = "E", "num_ingreso", "num_salida")
         If BE.Numero_Documento = 0 Then
-            Dim col = If(BE.Tipo_movimiento = "E", "num_ingreso", "num_salida")
             l.Ejecutar("UPDATE almacen SET " & col & " = COALESCE(" & col & ", 0) + 1 WHERE idalmacen = @a", "@a", BE.IdAlmacen)
             BE.Numero_Documento = Id(l.Escalar("SELECT " & col & " FROM almacen WHERE idalmacen = @a", "@a", BE.IdAlmacen))
+        ElseIf BE.Codigo_Documento = "007" OrElse BE.Codigo_Documento = "008" Then
+            ' A parte saved with the number its screen proposed from the counter, or one typed, moves the counter on to it.
+            l.Ejecutar("UPDATE almacen SET " & col & " = GREATEST(COALESCE(" & col & ", 0), @n) WHERE idalmacen = @a", "@a", BE.IdAlmacen, "@n", BE.Numero_Documento)
         End If
         If BE.Fecha.Year < 1753 Then BE.Fecha = Now
         If String.IsNullOrEmpty(BE.Codigo_Estado) Then BE.Codigo_Estado = "01"

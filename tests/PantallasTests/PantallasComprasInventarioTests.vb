@@ -442,6 +442,32 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
+    ''' <summary>Mov. Internos (199) and Partes de Salida (206), Nuevo in ALMACEN TIENDA, the warehouse chosen again, an AJUSTE POR INVENTARIO (SALIDA)
+    ''' of one line: Grabar saves the parte with the number the screen proposed, and the next Nuevo proposes another (issue 187).</summary>
+    <Fact>
+    Public Sub ParteGrabadoConElNumeroPropuestoNoSeRepiteEnElSiguiente()
+        For Each abrir In {Function() CType(New ParteEditMovInternos With {.IdRegistro = 0, .Codigo_Documento = "008", .idalmacen = 2, .origenForm = 1}, Form),
+                           Function() CType(New ParteEdit With {.IdRegistro = 0, .Codigo_Documento = "008", .idalmacen = 2, .origenForm = 2}, Form)}
+            Dim propuesto = 0, grabado = 0
+            PantallasDistribucionTests.Eligiendo(Sub()
+                                                     Using pantalla = abrir()
+                                                         pantalla.Show()
+                                                         Ctl(pantalla, "cbAlmacen").EditValue = 1
+                                                         Ctl(pantalla, "cbAlmacen").EditValue = 2
+                                                         Ctl(pantalla, "cbMovimiento").EditValue = 6
+                                                         Ctl(pantalla, "btnNuevo").PerformClick()
+                                                         propuesto = CInt(Ctl(pantalla, "txtNumero_documento").EditValue)
+                                                         CallByName(pantalla, "Grabar", CallType.Method)
+                                                         grabado = CInt(Ejecutar("SELECT numero_documento FROM kardex WHERE idkardex = @k", "@k", CInt(CallByName(pantalla, "IdRegistro", CallType.Get))))
+                                                     End Using
+                                                 End Sub)
+            Using pantalla = abrir()
+                pantalla.Show()
+                Assert.Equal({propuesto, grabado + 1}, {grabado, CInt(Ctl(pantalla, "txtNumero_documento").EditValue)})
+            End Using
+        Next
+    End Sub
+
     ''' <summary>A transfer of the quantity of 6000100002 from ALMACEN PRINCIPAL to CD TELAS, saved as ParteEdit saves it: its exit's id.</summary>
     Private Shared Function Transferencia(cantidad As Decimal) As Integer
         Return Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = 510, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D,

@@ -145,7 +145,7 @@ Public Class PantallasDistribucionTests
     End Sub
 
     ''' <summary>Runs the action picking 4 units of 1000100002 in the product list (ProductosInvetarios) it opens, answering Sí to its confirmations.</summary>
-    Private Shared Sub Eligiendo(accion As Action)
+    Friend Shared Sub Eligiendo(accion As Action)
         Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
                                    For Each f In Application.OpenForms.OfType(Of ProductosInvetarios).Where(Function(x) x.Visible).ToList()
