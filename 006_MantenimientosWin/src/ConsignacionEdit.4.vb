@@ -174,7 +174,8 @@ Partial Public Class ConsignacionEdit
             _detalle_be.Importe_impuesto = drRow2("importe_impuesto")
             _detalle_be.Importe_total = drRow2("importe_total")
             _detalle_be.Flag_inafecto = drRow2("flag_inafecto")
-            _detalle_be.Costo_Movimiento = 0
+            ' The goods leave at their average cost in the warehouse, as a parte's lines do.
+            _detalle_be.Costo_Movimiento = Kardex_BL.buscarCostoPorProducto(drRow2("codigo_producto"), busAlmacen.EditValue) * _detalle_be.Cantidad
             _detalle_be.Codigo_UniMed = Trim(drRow2("codigo_unimed"))
             _detalle_be.Partida = ""
             _detalle_be.IdOrden = 0

@@ -203,8 +203,10 @@ Public Class Documento_Transaccion_BL
             BE_Kardex.Idtransaccion = BE.IdTransaccion
             BE.IdKardex = Kardex_BL.Nuevo(BE_Kardex, Nothing, Nothing, Nothing, Nothing)
             Datos.Ejecutar("UPDATE cabecera_documento SET idkardex = @k WHERE idtransaccion = @id", "@k", BE.IdKardex, "@id", BE.IdTransaccion)
-            ' The goods exit made by the invoice is invoiced with it: no guide left to invoice.
-            Datos.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = cantidad WHERE idkardex = @k", "@k", BE.IdKardex)
+            ' The goods exit made by the invoice is invoiced with it: no guide left to invoice; its lines (a credit note's return too), which the screens give no cost,
+            ' move at the unit cost of the document's lines, as the quick sale's exit does.
+            Datos.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = cantidad, costo_movimiento = COALESCE(cantidad * (SELECT MAX(x.costo_unitario) FROM detalle_documento x " &
+                           "WHERE x.idtransaccion = @id AND x.codigo_producto = detalle_kardex.codigo_producto), costo_movimiento) WHERE idkardex = @k", "@k", BE.IdKardex, "@id", BE.IdTransaccion)
             Datos.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", BE.IdKardex)
         End If
         Return BE.IdTransaccion
@@ -258,12 +260,14 @@ Public Class Documento_Transaccion_BL
         If BE.Detalles IsNot Nothing Then
             For Each d In BE.Detalles
                 s += 1
-                ' Each line keeps its product's unit cost at the sale (the product view's average, as the register's lines get it), which the sales analyses read
+                ' Each line keeps its product's unit cost at the sale (the product view's average, as the register's lines get it), which the sales analyses read;
+                ' a credit note's line the cost its referenced sale's line went out at, which its goods come back at
                 l.Ejecutar("INSERT INTO detalle_documento (idtransaccion, secuencia, codigo_producto, producto, cantidad, cantidad_regalo, precio_unitario, porcentaje_descuento, " &
                     "importe_descuento, importe_subtotal, importe_impuesto, importe_total, flag_inafecto, idpedido, idtransaccion_percepcion, porc_percepcion, importe_percepcion, codigo_unimed_sunat, idkardex, costo_unitario) VALUES (@id, @s, " &
                     "@Codigo_Producto, @Producto, @Cantidad, @Cantidad_Regalo, @Precio_Unitario, @Porc_Descuento, @Descuento, @Importe_SubTotal, @Importe_Impuesto, @Importe_Total, " &
                     "COALESCE(@Flag_Inafecto, 'N'), @idpedido, @idtransaccion_percepcion, @Porc_Percepcion, @Importe_Percepcion, @Codigo_UniMed_SUNAT, @idkardex, " &
-                    "COALESCE((SELECT costo_unitario FROM busqueda_producto WHERE codigo_producto = CAST(@Codigo_Producto AS varchar)), 0))", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s))
+                    "COALESCE((SELECT MAX(o.costo_unitario) FROM detalle_documento o WHERE o.idtransaccion = @ref AND o.codigo_producto = CAST(@Codigo_Producto AS varchar)), " &
+                    "(SELECT costo_unitario FROM busqueda_producto WHERE codigo_producto = CAST(@Codigo_Producto AS varchar)), 0))", Datos.DeBE(d, "@id", BE.IdTransaccion, "@s", s, "@ref", BE.IdTransaccion_Origen))
             Next
             ' The order's lines invoiced are served: the document points at its order.
             Servir(l, BE.IdTransaccion, 1)

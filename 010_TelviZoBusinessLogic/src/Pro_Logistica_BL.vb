@@ -7,12 +7,12 @@ Public Class Pro_Logistica_BL
                            "AND k.codigo_estado <> '05' ORDER BY d.codigo_producto, k.idalmacen", "@a", FilasCompras.Id(IdAlmacen))
     End Function
 
-    ''' <summary>Recomputes the cost (costo_movimiento) of the warehouse's movements from the year on: entries raise the
-    ''' product's weighted average cost by their unit price, and each line is valued (its total) at the average cost of the moment.</summary>
+    ''' <summary>Recomputes the cost (costo_movimiento) of the warehouse's exits from the year on: entries raise the product's weighted
+    ''' average cost by their own cost (a purchase's or adjustment's, a return's the cost its goods left at), and each exit is valued (its total) at the average cost of the moment.</summary>
     Public Shared Function Recalcular(ByVal IdAlmacen As Object, ByVal Anio As Object) As Boolean
         Dim desde = New Date(Math.Max(FilasCompras.Id(Anio), 1900), 1, 1)
         Using l As New Datos.Lote()
-            Dim movimientos = l.Tabla("SELECT d.idkardex, d.secuencia, d.codigo_producto, d.cantidad, d.precio_unitario, k.tipo_movimiento, k.fecha FROM kardex k " &
+            Dim movimientos = l.Tabla("SELECT d.idkardex, d.secuencia, d.codigo_producto, d.cantidad, d.costo_movimiento, k.tipo_movimiento, k.fecha FROM kardex k " &
                                       "JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE k.idalmacen = @a AND k.codigo_estado <> '05' ORDER BY d.codigo_producto, k.fecha, k.idkardex, d.secuencia",
                                       "@a", FilasCompras.Id(IdAlmacen))
             Dim producto As String = Nothing, stock = 0D, promedio = 0D
@@ -21,13 +21,13 @@ Public Class Pro_Logistica_BL
                 Dim cantidad = If(IsDBNull(r("cantidad")), 0D, CDec(r("cantidad")))
                 If CStr(If(IsDBNull(r("tipo_movimiento")), "", r("tipo_movimiento"))) = "S" Then
                     stock -= cantidad
+                    If Not IsDBNull(r("fecha")) AndAlso CDate(r("fecha")) >= desde Then
+                        l.Ejecutar("UPDATE detalle_kardex SET costo_movimiento = @c WHERE idkardex = @k AND secuencia = @s", "@c", Math.Round(promedio * cantidad, 6), "@k", r("idkardex"), "@s", r("secuencia"))
+                    End If
                 Else
-                    Dim precio = If(IsDBNull(r("precio_unitario")), 0D, CDec(r("precio_unitario")))
+                    Dim precio = If(IsDBNull(r("costo_movimiento")) OrElse cantidad = 0, 0D, CDec(r("costo_movimiento")) / cantidad)
                     promedio = If(stock + cantidad <= 0, precio, (Math.Max(stock, 0D) * promedio + cantidad * precio) / (Math.Max(stock, 0D) + cantidad))
                     stock += cantidad
-                End If
-                If Not IsDBNull(r("fecha")) AndAlso CDate(r("fecha")) >= desde Then
-                    l.Ejecutar("UPDATE detalle_kardex SET costo_movimiento = @c WHERE idkardex = @k AND secuencia = @s", "@c", Math.Round(promedio * cantidad, 6), "@k", r("idkardex"), "@s", r("secuencia"))
                 End If
             Next
             l.Confirmar()

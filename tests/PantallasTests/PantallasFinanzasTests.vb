@@ -982,13 +982,9 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
-    ''' <summary>Reg. Doc. Ventas: an invoice saved (ZAPATILLA 2, AGUA 4) keeps on each line its product's unit cost at the sale, the average cost the
-    ''' product view gives (it stored 0, so the sales analyses costed it at nothing), and reopened shows it in its Costo column.</summary>
-    <Fact>
-    Public Sub VentaGrabadaGuardaElCostoDeSusLineas()
-        Dim lineas As New Queue(Of (String, Decimal))({("2000100001", 2D), ("3000100001", 4D)})
-        Dim costos = lineas.Select(Function(x) CDec(Ejecutar("SELECT costo_unitario FROM busqueda_producto WHERE codigo_producto = @p", "@p", x.Item1))).ToArray()
-        Dim id As Integer
+    ''' <summary>Reg. Doc. Ventas: an invoice for customer 774 of the products and quantities given, each line added through the line dialog, saved; its id.</summary>
+    Private Shared Function VentaEnRegDocVentas(ParamArray productos() As (String, Decimal)) As Integer
+        Dim lineas As New Queue(Of (String, Decimal))(productos)
         Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "001", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
                                    For Each d In Application.OpenForms.OfType(Of Tran_Documento_Venta_No_Registrado).Where(Function(x) x.Visible).ToList()
@@ -1002,12 +998,21 @@ Public Class PantallasFinanzasTests
             Ctl(F, "busCliente").Codigo = "774"
             Ctl(F, "cboMotivo").EditValue = "01"
             t.Start()
-            Ctl(F, "btnAgregar").PerformClick()
-            Ctl(F, "btnAgregar").PerformClick()
+            For Each p In productos
+                Ctl(F, "btnAgregar").PerformClick()
+            Next
             t.Stop()
             Confirmando(Sub() F.Grabar())
-            id = CInt(Split(CStr(F.Tag), "-")(1))
+            Return CInt(Split(CStr(F.Tag), "-")(1))
         End Using
+    End Function
+
+    ''' <summary>Reg. Doc. Ventas: an invoice saved (ZAPATILLA 2, AGUA 4) keeps on each line its product's unit cost at the sale, the average cost the
+    ''' product view gives (it stored 0, so the sales analyses costed it at nothing), and reopened shows it in its Costo column.</summary>
+    <Fact>
+    Public Sub VentaGrabadaGuardaElCostoDeSusLineas()
+        Dim costos = {"2000100001", "3000100001"}.Select(Function(p) CDec(Ejecutar("SELECT costo_unitario FROM busqueda_producto WHERE codigo_producto = @p", "@p", p))).ToArray()
+        Dim id = VentaEnRegDocVentas(("2000100001", 2D), ("3000100001", 4D))
         Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = id, .Codigo_documento = "001", .Flag_consignacion = "N"}
             F.Show()
             Assert.Equal(costos, DirectCast(Ctl(F, "gcDetalle").DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("costo_unitario"))).ToArray())
@@ -1039,6 +1044,17 @@ Public Class PantallasFinanzasTests
         End Using
         Dim filas = Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idpersona = 774 AND a.idtransaccion IN (" & factura.IdTransaccion & ", " & id & ")")
         Assert.Equal(118D + 50D, filas.Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("saldo"))))
+    End Sub
+
+    ''' <summary>Reg. Doc. Ventas: an invoice saved (ZAPATILLA 2, AGUA 4) takes its goods out of the warehouse at its lines' cost, each line's quantity at its
+    ''' unit cost, as the quick sale's exit carries it (its exit stored 0, so Kardex (233) valued the sale at nothing and its average drifted).</summary>
+    <Fact>
+    Public Sub VentaGrabadaSacaSusLineasDelAlmacenASuCosto()
+        Dim id = VentaEnRegDocVentas(("2000100001", 2D), ("3000100001", 4D))
+        Dim costo = Function(sql As String) {1, 2}.Select(Function(s) CDec(Ejecutar(sql, "@id", id, "@s", s))).ToArray()
+        Dim lineas = costo("SELECT cantidad * costo_unitario FROM detalle_documento WHERE idtransaccion = @id AND secuencia = @s")
+        Assert.All(lineas, Sub(c) Assert.True(c > 0))
+        Assert.Equal(lineas, costo("SELECT d.costo_movimiento FROM detalle_kardex d JOIN cabecera_documento c ON c.idkardex = d.idkardex WHERE c.idtransaccion = @id AND d.secuencia = @s"))
     End Sub
 
 End Class
