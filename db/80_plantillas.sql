@@ -114,10 +114,10 @@ SELECT 1, 'DOCUMENTO DE VENTA', $$<?xml version="1.0" encoding="utf-8"?>
 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 1 AND plantilla = 'DOCUMENTO DE VENTA');
 UPDATE mb_demo.documento_serie SET idplantilla = (SELECT MIN(idplantilla) FROM mb_demo.plantilla WHERE idtipo = 1 AND plantilla = 'DOCUMENTO DE VENTA')
 WHERE codigo_documento IN ('001', '002', '003', '004') AND idplantilla = 0;
--- The template that the seeded guide series prints through (RPTGuiaRemision's layout): the mass printing (195) and the
+-- The template that the seeded guide series prints through (RPTGuiaRemision's layout, Guia_Remision 5000): the mass printing (195) and the
 -- Parte de Salida's guide write the series' archivo to a file and load it, and print nothing for a series without one.
 INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
-SELECT 2, 'GUIA DE REMISION', $$<?xml version="1.0" encoding="utf-8"?>
+SELECT 5000, 'GUIA DE REMISION', $$<?xml version="1.0" encoding="utf-8"?>
 <XtraReport DataMember="" Landscape="false" DisplayName="Guía de remisión">
   <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="160">
     <Control Type="XRLabel" Name="lbTitulo" Text="Guía de remisión" Visible="true" X="0" Y="0" Width="650" Height="20" />
@@ -155,8 +155,8 @@ SELECT 2, 'GUIA DE REMISION', $$<?xml version="1.0" encoding="utf-8"?>
     </Control>
   </Control>
 </XtraReport>$$, 'S'
-WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 2 AND plantilla = 'GUIA DE REMISION');
-UPDATE mb_demo.documento_serie SET idplantilla = (SELECT MIN(idplantilla) FROM mb_demo.plantilla WHERE idtipo = 2 AND plantilla = 'GUIA DE REMISION')
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 5000 AND plantilla = 'GUIA DE REMISION');
+UPDATE mb_demo.documento_serie SET idplantilla = (SELECT MIN(idplantilla) FROM mb_demo.plantilla WHERE idtipo = 5000 AND plantilla = 'GUIA DE REMISION')
 WHERE codigo_documento = '005' AND idplantilla = 0;
 -- The templates that a parte (documents 007, 008, 040) prints through, by the type that ParteEdit (Parte 5071, Logistica 5037,
 -- ParteCosto 5068, LogisticaCosto 5069; under credential 111 Parte_Logistica 5070, Parte_LogisticaCosto 5067) and ParteEditMovInternos

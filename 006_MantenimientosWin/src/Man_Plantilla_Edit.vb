@@ -57,7 +57,7 @@ Partial Public Class Man_Plantilla_Edit
 
     Public Property Padre As Man_Plantilla
 
-    Private Sub cmdSalir_Click(sender As Object, e As EventArgs)
+    Private Sub cmdSalir_Click(sender As Object, e As EventArgs) Handles cmdSalir.Click
         Salir()
     End Sub
 

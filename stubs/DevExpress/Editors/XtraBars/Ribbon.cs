@@ -1,6 +1,7 @@
 // Stand-in for DevExpress.XtraBars.Ribbon: a RibbonControl is a strip with a tab per RibbonPage; each page shows
 // its groups' item links as ToolStrip buttons (the same bar items, raising ItemClick and answering their
-// ItemShortcut keys on the form, as bars do). RibbonStatusBar is a strip too.
+// ItemShortcut keys on the form, as bars do); its page header items (each after its caption) sit on a strip
+// above the tabs. RibbonStatusBar is a strip too.
 using System;
 using System.Collections.ObjectModel;
 using System.ComponentModel;
@@ -51,9 +52,10 @@ namespace DevExpress.XtraBars.Ribbon
     public class RibbonControl : Control, ISupportInitialize
     {
         readonly TabControl tabs = new TabControl { Dock = DockStyle.Fill };
+        readonly ToolStrip header = new ToolStrip { Dock = DockStyle.Top, GripStyle = ToolStripGripStyle.Hidden };
         readonly BarManager manager = new BarManager();
 
-        public RibbonControl() { Dock = DockStyle.Top; Height = 110; Controls.Add(tabs); manager.Form = this; }
+        public RibbonControl() { Dock = DockStyle.Top; Height = 110; Controls.Add(tabs); Controls.Add(header); manager.Form = this; }
 
         public RibbonPageCollection Pages { get; } = new RibbonPageCollection();
         public BarItems Items => manager.Items;
@@ -87,6 +89,14 @@ namespace DevExpress.XtraBars.Ribbon
         protected override void OnCreateControl()
         {
             base.OnCreateControl();
+            header.Items.Clear();
+            foreach (var l in PageHeaderItemLinks)
+            {
+                if (l.Item.Manager == null) manager.Items.Add(l.Item);
+                header.Items.Add(new ToolStripLabel(l.Item.Caption));
+                header.Items.Add(l.Item.CreateView(l, false));
+            }
+            header.Visible = header.Items.Count > 0;
             tabs.TabPages.Clear();
             foreach (var p in Pages)
             {
