@@ -130,8 +130,9 @@ Public Class Kardex_BL
         If BE.Numero_Documento = 0 Then
             l.Ejecutar("UPDATE almacen SET " & col & " = COALESCE(" & col & ", 0) + 1 WHERE idalmacen = @a", "@a", BE.IdAlmacen)
             BE.Numero_Documento = Id(l.Escalar("SELECT " & col & " FROM almacen WHERE idalmacen = @a", "@a", BE.IdAlmacen))
-        ElseIf BE.Codigo_Documento = "007" OrElse BE.Codigo_Documento = "008" Then
-            ' A parte saved with the number its screen proposed from the counter, or one typed, moves the counter on to it.
+        ElseIf BE.Numero_Serie = 0 AndAlso (BE.Codigo_Documento = "007" OrElse BE.Codigo_Documento = "008") Then
+            ' A parte of the counter's numbering (series 0) saved with the number its screen proposed from it, or one typed, moves the counter on to it
+            ' (a return that takes its guide's series and number doesn't).
             l.Ejecutar("UPDATE almacen SET " & col & " = GREATEST(COALESCE(" & col & ", 0), @n) WHERE idalmacen = @a", "@a", BE.IdAlmacen, "@n", BE.Numero_Documento)
         End If
         If BE.Fecha.Year < 1753 Then BE.Fecha = Now
