@@ -63,14 +63,15 @@ Public Class DocumentoVenta_BL
         "m.tarjeta_cuotas, m.idvale, f.flag_cheque, f.flag_pagocredito AS flag_credito, f.flag_gift_card, f.flag_vale, f.flag_venta_personal, f.flag_notacredito " &
         "FROM movimiento_caja_venta m LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = m.codigo_forma_pagoventa"
 
+    ' The register's person is a customer (tipo_persona 1), as the finders of the notes against its documents take it.
     Private Const InsertarCabecera As String = "INSERT INTO cabecera_documento (codigo_movimiento_caja, idempresa, idsucursal, idalmacen, codigo_documento, numero_serie, " &
-        "numero_documento, documento, fecha_documento, fecha_cancelacion, tipo_auxiliar, idpersona, nombre, identidad, tipo_identidad_sunat, direccion_entrega, codigo_moneda, " &
+        "numero_documento, documento, fecha_documento, fecha_cancelacion, tipo_auxiliar, idpersona, tipo_persona, nombre, identidad, tipo_identidad_sunat, direccion_entrega, codigo_moneda, " &
         "tipo_cambio, porcentaje_impuesto, importe_subtotal, importe_impuesto, importe_descuento, importe_total, importe_acuenta, importe_afecto, importe_inafecto, importe_icbper, " &
         "igv_adelantado, porcentaje_descuento, codigo_estado, codigo_banco, cuenta_banco, idvendedor, codigo_cajero_venta, codigo_documento_ref, documento_ref, " &
         "idtransaccion_referencia, codigo_movimiento_caja_ref, flag_docmanual, flag_pos, flag_notacredito, tipo_notacredito, flag_venta_personal, flag_venta_credito, " &
         "flag_dscto_precio, codigo_movimiento_sep, idcanal, idpromocion, puntos_ganados, tipo_venta, referencia, idmotivo_manual, motivo_sunat, tipo_cambio_venta, idticket, " &
         "usuario_creacion, maquina_creacion, idauditoria) VALUES (0, @empresa, @sucursal, @almacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, @Documento, " &
-        "COALESCE(@Fecha, CURRENT_TIMESTAMP), @Fecha_Cancelacion, COALESCE(@Tipo_Auxiliar, '01'), @Idpersona, @Nombre, @Identidad, @Tipo_Identidad_Sunat, @Direccion_Entrega, " &
+        "COALESCE(@Fecha, CURRENT_TIMESTAMP), @Fecha_Cancelacion, COALESCE(@Tipo_Auxiliar, '01'), @Idpersona, 1, @Nombre, @Identidad, @Tipo_Identidad_Sunat, @Direccion_Entrega, " &
         "COALESCE(@Codigo_Moneda, '01'), @Tipo_Cambio, @Porc_impuesto, @Importe_SubTotal, @Importe_Impuesto, @Importe_Descuento, @Importe_Total, @Importe_ACuenta, " &
         "@Importe_Afecto, @Importe_InAfecto, @IMPORTE_ICBPER, @IGV_Adelantado, @Porcentaje_Descuento, COALESCE(@Codigo_Estado, '12'), @Codigo_Banco, @Cuenta_Banco, " &
         "@Idvendedor, @Codigo_Cajero_Venta, @Codigo_Documento_Ref, @Documento_Ref, @Idtransaccion_referencia, @Codigo_Movimiento_Caja_Ref, COALESCE(@Flag_pos_manual, 'N'), " &

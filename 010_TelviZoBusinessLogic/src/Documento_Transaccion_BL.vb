@@ -186,13 +186,14 @@ Public Class Documento_Transaccion_BL
                 "porcentaje_impuesto, importe_subtotal, importe_impuesto, importe_descuento, importe_inafecto, importe_total, porcentaje_descuento, codigo_estado, codigo_banco, cuenta_banco, " &
                 "idvendedor, documento_ref, idtransaccion_referencia, glosa, comentario, idvoucher, iddistribucion, idproyecto, numero_unico, flag_afecta_inventario, flag_consignacion, " &
                 "flag_pos, flag_notacredito, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria, autorizacion, numero_establecimiento, numero_punto_emision, fecha_entrega, flag_precio_imponible, importe_afecto, importe_transporte, " &
-                "flagventainafecta, flagtransferenciagratuita, codigo_motivo, idmovimiento, modo_impresion, referencia, flag_igv_diferido, porc_percepcion, idpromocion, idcanal) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
+                "flagventainafecta, flagtransferenciagratuita, codigo_motivo, idmovimiento, modo_impresion, referencia, flag_igv_diferido, porc_percepcion, idpromocion, idcanal, " &
+                "motivo_sunat, tipo_notacredito, codigo_documento_ref) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
                 "@doc, @Fecha_Documento, @Fecha_Vencimiento, @IdPersona, @Tipo_Persona, @Nombre, @RucCliente, @Tipo_Identidad_Sunat, @Direccion, @Direccion_Entrega, @Codigo_Moneda, " &
                 "@Tipo_Cambio, @Codigo_ForPag, @Porc_Impuesto, @Importe_SubTotal, @Importe_IGV, @Importe_Descuento, @Importe_Inafecto, @Importe_Total, @Porc_Descuento, @Codigo_Estado, " &
                 "@Codigo_Banco, @Cuenta_Banco, @IdVendedor, @Documento_Referencia, @IdTransaccion_Origen, @Glosa, @Comentario, @IdVoucher, @IdDistribucion, @IdProyecto, @Numero_Unico, " &
                 "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', (SELECT COALESCE(MAX(flag_notacredito), 'N') FROM documento WHERE codigo_documento = @Codigo_Documento), 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria, @Autorizacion, @Numero_Establecimiento, @Numero_Punto_Emision, " &
                 "@Fecha_Entrega, @Flag_Precio_Imponible, @Importe_SubTotal, @Importe_transporte, @FlagVentaInafecta, @FlagTransferenciaGratuita, @Codigo_motivo, @Idmovimiento, @modo_impresion, " &
-                "@Referencia, @Flag_IGV_Diferido, @porc_percepcion, @idpromocion, @idcanal)",
+                "@Referencia, @Flag_IGV_Diferido, @porc_percepcion, @idpromocion, @idcanal, @Glosa_SUNAT, COALESCE(@CodigoTipoNota, 0), @Codigo_Documento_Referencia_SUNAT)",
                 Datos.DeBE(BE, "@doc", Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
             Lineas(l, BE, BEMovimientos)
             ' The series moves on to the number used, as the POS sale's does.
@@ -478,9 +479,9 @@ Public Class Documento_Transaccion_BL
         Return Datos.Tabla(Cartera & Datos.Filtro(Filtro) & ") a ORDER BY a.idtransaccion")
     End Function
 
-    ''' <summary>The credit notes of the period, the POS ones (flag_pos 'S', noted in the sale's flag_notacredito) with the others, all negative.</summary>
+    ''' <summary>The credit notes of the period, the POS ones (flag_pos 'S', noted in the sale's flag_notacredito) with the others, all negative, each with its type (tipo_notacredito).</summary>
     Public Shared Function traerTiposNC(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        Return Datos.Tabla(CarteraFirmada & " AND (c.flag_notacredito = 'S' OR a.flag_notacredito = 'S')" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento",
+        Return Datos.Tabla(CarteraFirmada.Replace("a.codigo_estado, e.estado", "a.codigo_estado, a.tipo_notacredito, e.estado") & " AND (c.flag_notacredito = 'S' OR a.flag_notacredito = 'S')" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a ORDER BY a.fecha_documento",
                            "@ini", FechaIni, "@fin", FechaFin)
     End Function
 

@@ -1046,6 +1046,32 @@ Public Class PantallasFinanzasTests
         Assert.Equal(118D + 50D, filas.Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("saldo"))))
     End Sub
 
+    ''' <summary>Reg. Doc. Ventas: a credit note (003) for TORTEVEX against its invoice, its SUNAT reason answered (07 DEVOLUCION POR ITEM), keeps the
+    ''' reason, its type and the invoice's SUNAT code; TipoNotaCredito (83) lists the note with its Tipo.</summary>
+    <Fact>
+    Public Sub NotaDeCreditoGuardaSuTipoYMotivoSunat()
+        Dim factura = VentaAlCredito(118D, persona:=774), id As Integer
+        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each m In Application.OpenForms.OfType(Of Motivo_Anulacion).ToList()
+                                       Ctl(m, "cbMotivoAnulacion").EditValue = "07"
+                                       m.Grabar()
+                                   Next
+                               End Sub
+            F.Show()
+            Ctl(F, "busDocumento").Codigo = "003"
+            Ctl(F, "busCliente").Codigo = "774"
+            Ctl(F, "cboMotivo").EditValue = "07"
+            Ctl(F, "busAlmacen").EditValue = 1
+            Ctl(F, "busDocRef").Codigo = CStr(factura.IdTransaccion)
+            t.Start()
+            Confirmando(Sub() F.Grabar())
+            id = CInt(Split(CStr(F.Tag), "-")(1))
+        End Using
+        Assert.Equal(7, CInt(Documento_Transaccion_BL.traerTiposNC(Nothing, Nothing, "a.idtransaccion=" & id).Rows(0)("tipo_notacredito")))
+        Assert.Equal("01", CStr(Ejecutar("SELECT codigo_documento_ref FROM cabecera_documento WHERE idtransaccion = @id AND motivo_sunat <> ''", "@id", id)))
+    End Sub
+
     ''' <summary>Reg. Doc. Ventas: an invoice saved (ZAPATILLA 2, AGUA 4) takes its goods out of the warehouse at its lines' cost, each line's quantity at its
     ''' unit cost, as the quick sale's exit carries it (its exit stored 0, so Kardex (233) valued the sale at nothing and its average drifted).</summary>
     <Fact>
