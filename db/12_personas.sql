@@ -79,7 +79,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.rs_persona (
 
 INSERT INTO mb_demo.persona (idpersona, persona, tipo_identidad, numero_identidad, direccion, flag_pnatural, flag_multiple, codigo_forpag, email1) VALUES
     (1, 'CLIENTES VARIOS', '02', '00000000', '-', 'S', 'S', '01', NULL),
-    (2, 'PROVEEDOR DEMO S.A.C.', '01', '20100130204', 'AV. INDUSTRIAL 456, LIMA', 'N', 'N', '01', 'ventas@proveedor.example'),
+    (2, 'PROVEEDOR DEMO S.A.C.', '01', '20100130204', 'AV. INDUSTRIAL 456, LIMA', 'N', 'N', '003', 'ventas@proveedor.example'),
     (3, 'PEREZ GOMEZ JUAN', '02', '12345678', 'JR. LOS OLIVOS 789, LIMA', 'S', 'N', '01', 'jperez@localhost'),
     (15, 'CLIENTE DEMO S.A.C.', '01', '20601234565', 'AV. JAVIER PRADO 1234, SAN ISIDRO', 'N', 'N', '01', 'compras@cliente.example');
 UPDATE mb_demo.persona SET apellido_paterno = 'PEREZ', apellido_materno = 'GOMEZ', nombres = 'JUAN' WHERE idpersona = 3;

@@ -125,10 +125,10 @@ Public Class CajasEdit
             BE.Flag_Cheque_Gerencia = "N"
             BE.Flag_Pago_Masivo = "N"
             BE.Flag_ticket = chkTicket.EditValue
-            BE.Idsucursal = CInt(cboSucursales.Codigo)
-            ' CInt needs a numeric series. Text it cannot convert raises an exception, which the
-            ' Catch below reports as an alert, so nothing is saved.
-            BE.Numero_serie = CInt(txtSerie.EditValue)
+            BE.Idsucursal = CInt(Val(cboSucursales.Codigo))
+            ' Val takes the branch and series as numbers: a box that is no point of sale has
+            ' neither (empty), which saves as 0.
+            BE.Numero_serie = CInt(Val(txtSerie.EditValue))
             BE.Numero_actual = CInt(seNumerador.EditValue)
             BE.Serie_Impresora = txtSerieImpresora.EditValue
             BE.Flag_Touch_Panel = chTouchPanel.EditValue

@@ -216,7 +216,7 @@ Public Class ContabilizarVentasCredito
 
                             Dim idVoucher As Integer = 0
 
-                            BEVou = voucherCobranza(fila("idtransaccion"))
+                            BEVou = voucherCobranza(fila("idtransaccion"), fila("movimiento"))
                             ' Nuevo_Credito returns the new voucher id. Only a positive id is
                             ' linked back to the collection, and a zero is not recorded in
                             ' msg_error_contabilizar.
@@ -247,25 +247,25 @@ Public Class ContabilizarVentasCredito
     End Sub
 
     ''' <summary>
-    ''' Builds a collection voucher from the TB rows with this idtransaccion. When several rows
-    ''' match, each pass replaces BEVou, and the voucher built for the last one is returned.
+    ''' Builds the collection voucher of the TB row with this idtransaccion and movimiento: the
+    ''' collection posts alone, other collections of the document (same day too) post by their own row.
     ''' </summary>
-    Public Function voucherCobranza(ByVal idtransaccion As Integer) As Voucher_BE
+    Public Function voucherCobranza(ByVal idtransaccion As Integer, ByVal movimiento As Integer) As Voucher_BE
         Try
 
             Dim glosa_documento As String = ""
             Dim doc As String = ""
 
-            For Each ro As DataRow In TB.Select("idtransaccion='" & idtransaccion & "'")
+            For Each ro As DataRow In TB.Select("idtransaccion='" & idtransaccion & "' AND movimiento='" & movimiento & "'")
 
                 'si nec docs agrupados 
                 Dim tablaCaja As New DataTable
 
                 glosa_documento = ro("documento")
 
-                ' One row per payment movement of the document on that collection date. Each
-                ' movement becomes the debit lines below, according to its payment method.
-                tablaCaja = DocumentoVenta_BL.traerMovimientosPorIDCredito(ro("idtransaccion"), ro("fecha_cobranza"))
+                ' The payment movement of this collection. It becomes the debit lines below,
+                ' according to its payment method.
+                tablaCaja = DocumentoVenta_BL.traerMovimientosPorIDCredito(ro("idtransaccion"), ro("fecha_cobranza"), ro("movimiento"))
 
                 ' Code "05" marks a voided document. The same code greys the row in the grid.
                 If ro("codigo_estado") = "05" Then

@@ -492,11 +492,13 @@ Public Class Compra_Orden_BL
             "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
-    ''' <summary>Purchases of the period per supplier (0 all) and currency: orders, amounts in soles and dollars.</summary>
+    ''' <summary>Purchases of the period of a supplier (0 all): one row per line of the orders (not annulled) issued between the dates,
+    ''' with the order's supplier and payment term (ResumenCompras reads them row by row).</summary>
     Public Shared Function resumenCompras(ByVal IdProveedor As Integer, ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
-        Return Datos.Tabla("SELECT o.idpersona, o.persona, o.codigo_moneda, o.mon, COUNT(*) AS ordenes, SUM(o.importe_total) AS importe_total, SUM(o.importe_soles) AS importe_soles, " &
-                           "SUM(o.importe_dolares) AS importe_dolares FROM (" & Lista & Fechas("a.fecha_emision", FechaIni, FechaFin) &
-                           " AND a.codigo_estado <> '05' AND (@p = 0 OR a.idpersona = @p)) o GROUP BY o.idpersona, o.persona, o.codigo_moneda, o.mon ORDER BY o.persona",
+        Return Datos.Tabla("SELECT b.idorden, a.idpersona, b.codigo_producto, b.descripcion_articulo AS producto, b.codigo_unimed, b.cantidad, pr.categoria, pr.linea, " &
+                           "fp.forma_pago, b.precio_unitario, b.porc_descuento, b.importe_total FROM compras_orden_cabecera a INNER JOIN compras_orden_detalle b ON b.idorden = a.idorden " &
+                           "LEFT JOIN producto pr ON pr.codigo_producto = b.codigo_producto LEFT JOIN forma_pago fp ON fp.codigo_forpag = a.codigo_forpag " &
+                           "WHERE a.codigo_estado <> '05' AND (@p = 0 OR a.idpersona = @p)" & Fechas("a.fecha_emision", FechaIni, FechaFin) & " ORDER BY a.fecha_emision, b.idorden, b.secuencia",
                            "@p", IdProveedor, "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 

@@ -329,13 +329,13 @@ Public Class DocumentoVenta_BL
         Return Datos.Tabla(Movimientos & " WHERE m.idtransaccion = @id ORDER BY m.secuencia_movimiento", "@id", CInt(Val(If(Idtransaccion, 0))))
     End Function
 
-    ''' <summary>The payments of the credit sale's collection of that day (movimiento_documento, not annulled): form, currency and
-    ''' amount, importe_total in soles as its posting (ContabilizarVentasCredito) debits it.</summary>
-    Public Shared Function traerMovimientosPorIDCredito(ByVal Idtransaccion As Object, ByVal Fecha_Cobranza As Object) As DataTable
+    ''' <summary>The payments of the credit sale's collection of that day (movimiento_documento, not annulled; Movimiento given: that collection
+    ''' only, as its posting credits it alone): form, currency and amount, importe_total in soles as its posting (ContabilizarVentasCredito) debits it.</summary>
+    Public Shared Function traerMovimientosPorIDCredito(ByVal Idtransaccion As Object, ByVal Fecha_Cobranza As Object, Optional ByVal Movimiento As Object = 0) As DataTable
         Return Datos.Tabla("SELECT q.idtransaccion, q.movimiento, q.fecha_cobranza AS fecha, q.glosa, q.codigo_moneda, q.tipo_cambio, q.importe, q.importe_mn AS importe_total, " &
                            "q.codigo_forma_pagoventa, f.forma_pagoventa, f.cuenta FROM movimiento_documento q LEFT JOIN forma_pago_venta f ON f.codigo_forma_pagoventa = q.codigo_forma_pagoventa " &
-                           "WHERE q.idtransaccion = @id AND q.codigo_estado <> '05' AND (CAST(@f AS timestamp) IS NULL OR CAST(q.fecha_cobranza AS date) = CAST(@f AS date)) ORDER BY q.movimiento",
-                           "@id", CInt(Val(If(Idtransaccion, 0))), "@f", Fecha(Fecha_Cobranza))
+                           "WHERE q.idtransaccion = @id AND q.codigo_estado <> '05' AND (CAST(@f AS timestamp) IS NULL OR CAST(q.fecha_cobranza AS date) = CAST(@f AS date)) AND (@m = 0 OR q.movimiento = @m) ORDER BY q.movimiento",
+                           "@id", CInt(Val(If(Idtransaccion, 0))), "@f", Fecha(Fecha_Cobranza), "@m", CInt(Val(If(Movimiento, 0))))
     End Function
 
     ' ---- shared with the other sales classes

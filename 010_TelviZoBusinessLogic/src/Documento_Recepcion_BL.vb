@@ -54,6 +54,7 @@ Public Class Documento_Recepcion_BL
 
     Public Shared Function Nuevo(ByVal BE As Documento_Recepcion_BE) As Boolean
         Dim o As Object = BE
+        BE.Tipo_Persona = 2 ' a supplier's document (the screens set none; payables are picked by tipo_persona 2)
         Using l As New Datos.Lote()
             Dim aud = l.Auditar(0, "CREACION")
             Dim id = l.Insertar("INSERT INTO documentos_recepcion_cabecera (" & Campos & ", codigo_estado, idempresa, idauditoria) VALUES (@" & Campos.Replace(", ", ", @") & ", '03', @e, @aud)",
@@ -69,6 +70,7 @@ Public Class Documento_Recepcion_BL
     Public Shared Function Actualiza(ByVal BE As Documento_Recepcion_BE) As Boolean
         Dim o As Object = BE
         Dim id = FilasCompras.Id(Leer(BE, "Codigo_Recepcion"))
+        BE.Tipo_Persona = 2
         Using l As New Datos.Lote()
             Dim aud = l.Auditar(FilasCompras.Id(Leer(BE, "IdAuditoria")), "MODIFICACION")
             If l.Ejecutar("UPDATE documentos_recepcion_cabecera SET " & String.Join(", ", Campos.Split(","c).Select(Function(c) c.Trim() & " = @" & c.Trim())) &

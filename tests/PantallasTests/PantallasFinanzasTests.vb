@@ -224,6 +224,30 @@ Public Class PantallasFinanzasTests
         Assert.StartsWith("IN-", CStr(Documento_Transaccion_BL.Listar_Todos_Cabecera_Credito(Today, Today, "a.idtransaccion=" & doc.IdTransaccion).Rows(0)("comprobante_cobranza")))
     End Sub
 
+    ''' <summary>Contabilizar Ventas Crédito (319): of an invoice collected twice on one day (US$ 20.00 = S/ 75.00, then S/ 119.80), the ticked
+    ''' S/ 119.80 is posted alone, balanced; the US$ one, ticked later, is posted alone, balanced, too.</summary>
+    <Fact>
+    Public Sub CobranzaDelMismoDiaSeContabilizaSolaYCuadrada()
+        Dim doc = VentaAlCredito(194.8D)
+        Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {
+            New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_forma_pagoventa = "001", .codigo_moneda = "02",
+                .tipo_cambio = 3.75D, .importe = 20D, .importe_mn = 75D, .importe_me = 20D},
+            New Documento_Transaccion_BE.MovimientoBE With {.idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_forma_pagoventa = "001", .codigo_moneda = "01",
+                .tipo_cambio = 3.75D, .importe = 119.8D, .importe_mn = 119.8D, .importe_me = 31.95D}})
+        For Each m In {2, 1}
+            Using F As New ContabilizarVentasCredito
+                F.Show()
+                F.actualizar_inicio() : F.actualizar_fin()
+                DirectCast(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion=" & doc.IdTransaccion & " AND movimiento=" & m)(0)("ok") = True
+                F.voucherInicio()
+            End Using
+        Next
+        Dim asiento = Function(m As Integer) Ejecutar("SELECT string_agg(dh || ' ' || importe_soles, ', ' ORDER BY dh) FROM voucher_detalle WHERE idvoucher = " &
+                                                      "(SELECT idvoucher_cobranza FROM movimiento_documento WHERE idtransaccion = @t AND movimiento = @m)", "@t", doc.IdTransaccion, "@m", m)
+        Assert.Equal("D 119.80, H 119.80", asiento(2))
+        Assert.Equal("D 75.00, H 75.00", asiento(1))
+    End Sub
+
     ''' <summary>Reg. Doc. Ventas (51): Anular of an invoice whose collection is posted (Contabilizar Ventas Crédito, 319) is refused, as before it is posted.</summary>
     <Fact>
     Public Sub AnularVentaConCobranzaContabilizadaSeNiega()
