@@ -174,8 +174,9 @@ Partial Public Class ConsignacionEdit
             _detalle_be.Importe_impuesto = drRow2("importe_impuesto")
             _detalle_be.Importe_total = drRow2("importe_total")
             _detalle_be.Flag_inafecto = drRow2("flag_inafecto")
-            ' The goods leave at their average cost in the warehouse, as a parte's lines do.
+            ' The goods leave at their average cost in the warehouse, in soles and in dollars, as a parte's lines do.
             _detalle_be.Costo_Movimiento = Kardex_BL.buscarCostoPorProducto(drRow2("codigo_producto"), busAlmacen.EditValue) * _detalle_be.Cantidad
+            _detalle_be.Costo_MovimientoD = Kardex_BL.buscarCostoPorProductoMoneda(drRow2("codigo_producto"), busAlmacen.EditValue, "002") * _detalle_be.Cantidad
             _detalle_be.Codigo_UniMed = Trim(drRow2("codigo_unimed"))
             _detalle_be.Partida = ""
             _detalle_be.IdOrden = 0

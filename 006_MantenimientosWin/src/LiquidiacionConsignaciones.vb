@@ -176,9 +176,10 @@ Public Class LiquidiacionConsignaciones
                         det.Codigo_Producto = rv("codigo_producto")
                         det.Cantidad = Format(cantidad, "n4")
                         det.Precio_Unitario = Format(rv("precio_unitario"), "n")
-                        ' The goods come back at the cost the consignment took them out at: its line's unit cost times the
+                        ' The goods come back at the cost the consignment took them out at, in soles and in dollars: its line's unit cost times the
                         ' quantity returned. For example, 10.00 × 3.0000 = 30.
                         det.Costo_Movimiento = rv("costo_unit_soles") * cantidad
+                        det.Costo_MovimientoD = rv("costo_unit_dolares") * cantidad
                         det.Codigo_UniMed = Trim(rv("codigo_unimed"))
                         det.Partida = ""
                         det.Cantidad_Atendida_Orden_Compra = 0

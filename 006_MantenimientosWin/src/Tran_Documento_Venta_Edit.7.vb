@@ -249,6 +249,8 @@ Partial Public Class Tran_Documento_Venta_Edit
                             IdDoc = Kardex_BL.Nuevo(BEKardex, Nothing, Nothing, Nothing, Nothing)
                             ' The sale's exit names that return, which annulling the sale annuls with it.
                             BE_Kardex.Idkardex_consignacion = IdDoc
+                            ' The sale's exit, whose motive (VENTA CONTRA GUIA) names no movement, leaves by the sales movement.
+                            BE_Kardex.IdMovimiento = Almacen_Movimiento_BL.buscaMovimento("flag_venta", "S", "S")
                         End If
 
                         BE.TipoVenta = "C"

@@ -94,7 +94,7 @@ Public Class ConsultasStock_BL
     ''' Each product and warehouse with a balance before Desde opens with a row SALDO INICIAL (idkardex 0) that carries it as an entry of its units and value,
     ''' so that a running total over the rows starts from it; campo_calculado is each row's entries less exits.</summary>
     Private Shared Function Movimientos(Desde As Date, Hasta As Date, IdAlmacen As Object, Codigo_Producto As String, Moneda As Object) As DataTable
-        Dim costo = If(Texto(Moneda) = "002", "d.costo_movimientod", "d.costo_movimiento")
+        Dim costo = If(Texto(Moneda) = "02", "d.costo_movimientod", "d.costo_movimiento")
         Return Datos.Tabla("WITH x AS (SELECT k.fecha, k.idkardex, d.secuencia, al.almacen, m.movimiento_almacen, k.codigo_documento, " &
             "CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS guia, k.glosa, k.nombre AS razon_social, d.codigo_producto AS Codigo, " &
             "p.producto AS Producto, CASE WHEN k.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS Ingresos, CASE WHEN k.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS Salidas, " &

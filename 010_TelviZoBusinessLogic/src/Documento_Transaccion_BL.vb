@@ -208,6 +208,17 @@ Public Class Documento_Transaccion_BL
             ' move at the unit cost of the document's lines, as the quick sale's exit does.
             Datos.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = cantidad, costo_movimiento = COALESCE(cantidad * (SELECT MAX(x.costo_unitario) FROM detalle_documento x " &
                            "WHERE x.idtransaccion = @id AND x.codigo_producto = detalle_kardex.codigo_producto), costo_movimiento) WHERE idkardex = @k", "@k", BE.IdKardex, "@id", BE.IdTransaccion)
+            ' Their dollar cost is that cost at the exit's exchange rate, as Mov. Internos' lines carry it.
+            Datos.Ejecutar("UPDATE detalle_kardex SET costo_movimientod = costo_movimiento / k.tipo_cambio_almacen FROM kardex k WHERE k.idkardex = detalle_kardex.idkardex " &
+                           "AND k.idkardex = @k AND k.tipo_cambio_almacen > 0", "@k", BE.IdKardex)
+            ' A consignment's automatic return (idkardex_consignacion), saved before the sale without cost, comes back at the unit cost its consignment's lines
+            ' (the sale's lines' idkardex) went out at, in soles and in dollars, as Liquidación de Consignaciones' return does.
+            If BE_Kardex.Idkardex_consignacion > 0 Then
+                Datos.Ejecutar("UPDATE detalle_kardex SET (costo_movimiento, costo_movimientod) = (SELECT COALESCE(detalle_kardex.cantidad * MAX(c.costo_movimiento / NULLIF(c.cantidad, 0)), " &
+                               "detalle_kardex.costo_movimiento), COALESCE(detalle_kardex.cantidad * MAX(c.costo_movimientod / NULLIF(c.cantidad, 0)), detalle_kardex.costo_movimientod) " &
+                               "FROM detalle_documento x JOIN detalle_kardex c ON c.idkardex = x.idkardex AND c.codigo_producto = x.codigo_producto " &
+                               "WHERE x.idtransaccion = @id AND x.codigo_producto = detalle_kardex.codigo_producto) WHERE idkardex = @r", "@r", BE_Kardex.Idkardex_consignacion, "@id", BE.IdTransaccion)
+            End If
             Datos.Ejecutar(Pedidos_BL.EstadoDeKardex, "@k", BE.IdKardex)
         End If
         Return BE.IdTransaccion

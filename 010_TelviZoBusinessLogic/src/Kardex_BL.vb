@@ -640,8 +640,10 @@ Public Class Kardex_BL
         Dim s As New Kardex_BE With {.IdAlmacen = E_C.IdAlmacen_Origen, .Idalmacen_destino = E_C.IdAlmacen_Destino, .Codigo_Documento = "005", .Fecha = Now,
             .IdMovimiento = Id(mov.Rows(0)("idmovimiento")), .Tipo_movimiento = "S", .idreposicion = E_C.IdReposicion, .idempresa = E_C.IdEmpresa, .Glosa = E_C.Glosa,
             .Detalles = New List(Of Kardex_BE.DetalleBE)}
+        ' The goods leave the origin and enter the destination at the origin's average cost, in soles and in dollars (002), as Mov. Internos costs a transfer.
         For Each d In Lista_Detalle
-            s.Detalles.Add(New Kardex_BE.DetalleBE With {.Codigo_Producto = d.Codigo_Producto, .Cantidad = d.Cantidad, .Precio_Unitario = d.Precio_Unitario})
+            s.Detalles.Add(New Kardex_BE.DetalleBE With {.Codigo_Producto = d.Codigo_Producto, .Cantidad = d.Cantidad, .Precio_Unitario = d.Precio_Unitario,
+                .Costo_Movimiento = Costo(d.Codigo_Producto, E_C.IdAlmacen_Origen) * d.Cantidad, .Costo_MovimientoD = Costo(d.Codigo_Producto, E_C.IdAlmacen_Origen, "002") * d.Cantidad})
         Next
         Dim e As New Kardex_BE With {.IdAlmacen = E_C.IdAlmacen_Destino, .idalmacen_origen = E_C.IdAlmacen_Origen, .Codigo_Documento = "007", .Fecha = Now,
             .IdMovimiento = Id(mov.Rows(0)("idmovimiento_inverso")), .Tipo_movimiento = "E", .idreposicion = E_C.IdReposicion, .idempresa = E_C.IdEmpresa, .Glosa = E_C.Glosa}

@@ -312,11 +312,12 @@ Public Class PantallasConsignacionTests
     End Function
 
     ''' <summary>A consignment to customer 15 of one line, as 36 saves it; flag: its prices without IGV (S) or with it (N); otra: the units of a
-    ''' second line of the same product and price, after it (its amounts pro rata).</summary>
+    ''' second line of the same product and price, after it (its amounts pro rata); costo: the unit cost in soles its goods go out at (in dollars at its rate, 3.5).</summary>
     Private Shared Function Consignacion(producto As String, cantidad As Decimal, precio As Decimal, descuento As Decimal, subtotal As Decimal, impuesto As Decimal, flag As String,
-                                         Optional otra As Decimal = 0) As Integer
+                                         Optional otra As Decimal = 0, Optional costo As Decimal = 0) As Integer
         Dim linea = Function(c As Decimal) New Kardex_BE.DetalleBE With {.Codigo_Producto = producto, .Codigo_UniMed = "01", .Glosa_detalle = "", .Partida = "", .Cantidad = c,
-            .Precio_Unitario = precio, .Porc_descuento = descuento, .Importe_subtotal = subtotal * c / cantidad, .Importe_impuesto = impuesto * c / cantidad, .Importe_total = (subtotal + impuesto) * c / cantidad}
+            .Precio_Unitario = precio, .Porc_descuento = descuento, .Importe_subtotal = subtotal * c / cantidad, .Importe_impuesto = impuesto * c / cantidad, .Importe_total = (subtotal + impuesto) * c / cantidad,
+            .Costo_Movimiento = costo * c, .Costo_MovimientoD = costo * c / 3.5D}
         Return Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
             .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Codigo_forpag = "001", .flag_precio_imponible = flag,
             .Detalles = {linea(cantidad), linea(otra)}.Where(Function(d) d.Cantidad > 0).ToList()})
@@ -380,6 +381,30 @@ Public Class PantallasConsignacionTests
             End Using
             factura = CInt(Ejecutar("SELECT MAX(idtransaccion) FROM detalle_documento WHERE idkardex = @k", "@k", id))
             Assert.Equal({0D, 4D}, pendientes())
+        Finally
+            If factura > 0 Then PantallasFinanzasTests.AnularEnRegDocVentas(factura)
+            Kardex_BL.Anula(id, 0)
+        End Try
+    End Sub
+
+    ''' <summary>Liquidación de Consignaciones (25): a consignment of 3 CAJA that went out at 14.00 a unit (US$ 4.00) ticked and invoiced with Genera Factura
+    ''' and Reg. Doc. Ventas' Grabar: its automatic return (007) brings the 3 back at that cost, as Genera Devolución does (they entered at 0), and
+    ''' the sale's exit leaves by the sales movement (2, VENTA; it had none).</summary>
+    <Fact>
+    Public Sub Liquidacion_facturada_devuelve_la_consignacion_a_su_costo()
+        Dim id = Consignacion("6000100001", 3, 15, 0, 38.14D, 6.86D, Nothing, costo:=14D), factura = 0
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
+                Enfocar(vista, id)
+                MarcarEnfocada(liquidacion)
+                Ctl(liquidacion, "btnFactura").PerformClick()
+                Confirmando(AddressOf Application.OpenForms.OfType(Of Tran_Documento_Venta_Edit).Last().Grabar)
+            End Using
+            factura = CInt(Ejecutar("SELECT MAX(idtransaccion) FROM detalle_documento WHERE idkardex = @k", "@k", id))
+            Assert.Equal("42.000000 12.000000 2", CStr(Ejecutar("SELECT d.costo_movimiento || ' ' || d.costo_movimientod || ' ' || s.idmovimiento FROM cabecera_documento c " &
+                                                               "JOIN kardex s ON s.idkardex = c.idkardex JOIN detalle_kardex d ON d.idkardex = s.idkardex_consignacion WHERE c.idtransaccion = @t", "@t", factura)))
         Finally
             If factura > 0 Then PantallasFinanzasTests.AnularEnRegDocVentas(factura)
             Kardex_BL.Anula(id, 0)
