@@ -215,7 +215,7 @@ INSERT INTO mb_demo.tipo_cuenta (tipo_cuenta, descripcion) VALUES ('01', 'AHORRO
 INSERT INTO mb_demo.tipo_calculo (codigo, descripcion) VALUES ('1', 'POR IMPUESTO'), ('2', 'POR IMPORTE'), ('3', 'POR CANTIDAD Y PRECIO');
 -- The kinds of layout that Plantillas (413, Man_Plantilla_Edit) makes, each from its report class, by the number that its print reads (ePlantilla).
 INSERT INTO mb_demo.tipo_plantilla (idtipo, tipo_plantilla) VALUES (1, 'DOCUMENTOS DE VENTA'), (2, 'COMPROBANTE DE RETENCION'), (3, 'CHEQUE'),
-    (51, 'LETRAS POR COBRAR'), (5003, 'SOLICITUD DE COMPRA'), (5009, 'ORDEN DE COMPRA'), (5010, 'PROFORMA'), (5011, 'CUADRO COMPARATIVO'),
+    (7, 'LETRAS POR COBRAR'), (5003, 'SOLICITUD DE COMPRA'), (5009, 'ORDEN DE COMPRA'), (5010, 'PROFORMA'), (5011, 'CUADRO COMPARATIVO'),
     (5013, 'REQUERIMIENTOS'), (5014, 'ANALISIS DE VENTAS'), (5015, 'CONSUMO POR PARTIDAS'), (5016, 'DETALLE DE MOVIMIENTOS'),
     (5017, 'RANKING DE PRODUCTOS'), (5018, 'RANKING DE PROVEEDORES'), (5020, 'BIND CARD VALORIZADO'), (5021, 'BIND CARD'),
     (5022, 'KARDEX POR ALMACEN VALORIZADO'), (5025, 'PERCEPCION'), (5026, 'PEDIDO'), (5035, 'ROTULO'), (5036, 'CHECKLIST DE TRANSFERENCIA');

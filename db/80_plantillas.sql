@@ -266,6 +266,44 @@ SELECT 5028, 'SALIDA POR CONSIGNACION', $$<?xml version="1.0" encoding="utf-8"?>
   </Control>
 </XtraReport>$$, 'S'
 WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 5028);
+-- The template that a letter prints through (Letra_x_Cobrar 7, which Plantillas makes as LETRAS POR COBRAR): Letras por Cobrar (307)
+-- and the mass invoicing's Imprimir LE load it onto Rpt_Letra_x_Cobrar and bind the rows of their fnEstructura (TB_LETRA_X_COBRAR),
+-- one letter a row, and the drawer (girador).
+INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
+SELECT 7, 'LETRA POR COBRAR', $$<?xml version="1.0" encoding="utf-8"?>
+<XtraReport DataMember="TB_LETRA_X_COBRAR" Landscape="false" DisplayName="Letra de cambio">
+  <Parameter Name="girador" Type="System.String" Description="" Visible="false" Value="" />
+  <Control Type="DetailBand" Name="Detail" Text="" Visible="true" X="0" Y="0" Width="0" Height="160">
+    <Control Type="XRLabel" Name="lb_empresa" Text="" Visible="true" X="0" Y="0" Width="650" Height="20">
+      <Binding Property="Text" Member="empresa" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_documento" Text="" Visible="true" X="0" Y="20" Width="650" Height="20">
+      <Expression Event="BeforePrint" Property="Text" Value="'Letra Nro: ' + [documento]" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_fecha" Text="" Visible="true" X="0" Y="40" Width="325" Height="20">
+      <Expression Event="BeforePrint" Property="Text" Value="'Giro: ' + [fecha]" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_fecha_vencimiento" Text="" Visible="true" X="325" Y="40" Width="325" Height="20">
+      <Expression Event="BeforePrint" Property="Text" Value="'Vencimiento: ' + [fecha_vencimiento]" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_importe" Text="" Visible="true" X="0" Y="60" Width="650" Height="20">
+      <Expression Event="BeforePrint" Property="Text" Value="'Importe: ' + [importe]" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_importe_letras" Text="" Visible="true" X="0" Y="80" Width="650" Height="20">
+      <Binding Property="Text" Member="importe_letras" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_persona" Text="" Visible="true" X="0" Y="100" Width="650" Height="20">
+      <Expression Event="BeforePrint" Property="Text" Value="'Aceptante: ' + [persona] + ' ' + [persona_ruc]" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_persona_direccion" Text="" Visible="true" X="0" Y="120" Width="650" Height="20">
+      <Expression Event="BeforePrint" Property="Text" Value="[persona_direccion] + ' ' + [persona_telefono]" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_girador" Text="" Visible="true" X="0" Y="140" Width="650" Height="20">
+      <Expression Event="BeforePrint" Property="Text" Value="'Girador: ' + [Parameters.girador]" />
+    </Control>
+  </Control>
+</XtraReport>$$, 'S'
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 7);
 -- The template that a guide prints through in print mode 3, by colour and size (Guia_Remision_por_Color_y_Talla 5008): Impresión
 -- Masiva Documentos (195) and a parte's guide (ParteEdit) load it onto RPTGuiaRemision and bind its pivot grid (XrPivotGrid1, which
 -- takes the report's own fields: model and colour by size) to the lines of Kardex_BL.listaGuiaRemision that they fill.

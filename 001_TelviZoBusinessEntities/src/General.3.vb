@@ -1355,7 +1355,9 @@ Partial Public Module General
         Logistica = 5037
         ParteSinDetalleSinCosto = 5038
         retencion = Comprobante_Retencion
-        Letra_x_Cobrar = Letras_x_Cobrar
+        ' The letter's own layout, the number its print reads (Tran_Documento_Letra_X_Cobrar_Edit, FacturarGuiasMasiva); credential 38's
+        ' subreport reads Letras_x_Cobrar.
+        Letra_x_Cobrar = 7
         Parte_Trabajo = 5041
         Parte_Trabajo_Cantidad = 5042
         Solicitud_Compra = Solicitud

@@ -136,6 +136,8 @@ Partial Public Class Tran_Orden_Compra_Edit
                     btnEliminar.Enabled = False
                 End If
             End If
+            ' The order's criteria, which Imprimir prints and Grabar saves again for a foreign order.
+            TBCriterios = Compra_Orden_BL.Listar_Criterios(_Id_Registro)
             gcDetalle.DataSource = TB
             gvDetalle.BestFitColumns()
             ' Line amounts must be computed before the labels sum importe_total.

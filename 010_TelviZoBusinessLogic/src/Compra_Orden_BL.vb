@@ -69,7 +69,8 @@ Public Class Compra_Orden_BL
     End Function
 
     Public Shared Function Listar_Todos_Detalles(ByVal IdOrden As Object) As DataTable
-        Return Datos.Tabla("SELECT c.*, o.numero_orden, o.tipo_cambio, o.idpersona, COALESCE(o.incluye_impuesto, 'N') AS incluye_impuesto, o.porc_impuesto FROM (" & Detalle & " WHERE b.idorden = @id) c JOIN compras_orden_cabecera o ON o.idorden = c.idorden ORDER BY c.secuencia", "@id", FilasCompras.Id(IdOrden))
+        Return Datos.Tabla("SELECT c.*, o.numero_orden, o.tipo_cambio, o.idpersona, COALESCE(o.incluye_impuesto, 'N') AS incluye_impuesto, o.porc_impuesto, o.nroordenorigen AS oc_origen, o.condicion_pago, " &
+                           "(SELECT f.forma_pago FROM forma_pago f WHERE f.codigo_forpag = o.codigo_forpag) AS forma_pago, (SELECT COALESCE(a.direccion, '') FROM almacen a WHERE a.idalmacen = c.idalmacen) AS direccion_almacen FROM (" & Detalle & " WHERE b.idorden = @id) c JOIN compras_orden_cabecera o ON o.idorden = c.idorden ORDER BY c.secuencia", "@id", FilasCompras.Id(IdOrden))
     End Function
 
     ''' <summary>Lines of the order with that number; Filtro is given SQL over b (the header).</summary>
@@ -91,6 +92,12 @@ Public Class Compra_Orden_BL
 
     Public Shared Function Listar_Todos_Detalles_Distribuciones_centrocosto(ByVal IdOrden As Object) As DataTable
         Return Listar_Todos_Detalles_Distribuciones(IdOrden, "")
+    End Function
+
+    ''' <summary>The order's foreign-purchase criteria (idcriterio, criterio, observacion, flag_impresion), as CriteriosExteriorOC leaves them.</summary>
+    Public Shared Function Listar_Criterios(ByVal IdOrden As Object) As DataTable
+        Return Datos.Tabla("SELECT c.idcriterio, x.criterio, c.observacion, c.flag_impresion FROM compras_orden_criterio c LEFT JOIN criterios_exterior x ON x.idcriterio = c.idcriterio " &
+                           "WHERE c.idorden = @id ORDER BY x.criterio", "@id", FilasCompras.Id(IdOrden))
     End Function
 
     ''' <summary>The order with its lines (and their distributions), criteria and progress; an empty entity when none.</summary>
@@ -308,7 +315,7 @@ Public Class Compra_Orden_BL
 
     ''' <summary>The approvers of the tray by level: who, whether required, whether and when they approved.</summary>
     Public Shared Function rutaAprobacion(ByVal IdBandeja As Object) As DataTable
-        Return Datos.Tabla("SELECT d.idbandeja, d.nivel, d.codigo_usuario, u.nombre AS usuario, d.requerido, d.flag_aprobado, d.fecha_aprobacion, d.obs FROM compras_bandeja_detalle d " &
+        Return Datos.Tabla("SELECT d.idbandeja, d.nivel, d.nivel AS secuencia, d.codigo_usuario, u.nombre AS usuario, u.nombre, d.requerido, d.flag_aprobado, d.fecha_aprobacion, d.obs FROM compras_bandeja_detalle d " &
                            "LEFT JOIN usuario u ON u.codigo_usuario = d.codigo_usuario WHERE d.idbandeja = @b ORDER BY d.nivel, d.codigo_usuario", "@b", FilasCompras.Id(IdBandeja))
     End Function
 
@@ -364,7 +371,7 @@ Public Class Compra_Orden_BL
 
     ''' <summary>The budget approvers the order was sent to, and whether they approved.</summary>
     Public Shared Function buscaAprobadorPPTO(ByVal IdOrden As Object) As DataTable
-        Return Datos.Tabla("SELECT d.codigo_usuario, u.nombre AS usuario, d.nivel, d.flag_aprobado, d.fecha_aprobacion FROM compras_bandeja b JOIN compras_bandeja_detalle d ON d.idbandeja = b.idbandeja " &
+        Return Datos.Tabla("SELECT d.codigo_usuario, u.nombre AS usuario, u.nombre, d.nivel, d.nivel AS secuencia, d.requerido, d.flag_aprobado, d.fecha_aprobacion FROM compras_bandeja b JOIN compras_bandeja_detalle d ON d.idbandeja = b.idbandeja " &
                            "LEFT JOIN usuario u ON u.codigo_usuario = d.codigo_usuario WHERE b.codigo_documento = 'PP' AND b.iddocumento = @id ORDER BY b.idbandeja DESC", "@id", FilasCompras.Id(IdOrden))
     End Function
 

@@ -26,6 +26,7 @@ Public Class Compra_Solicitud_BL
         "b.cantidad_solicitada, b.obs_item, b.codigo_unimed, b.codigo_presentacion, b.precio_referencial, b.idpersona_proveedor_ref, b.cantidad_proforma, b.cantidad_atendida, " &
         "b.cantidad_solicitada - b.cantidad_atendida AS cantidad_pendiente, b.centro_costo, b.importe_total, b.fecha_entrega, b.codigo_estado, e.estado, b.partida, b.cuenta, " &
         "b.tipo_compra, (SELECT MIN(c.codigo_compra) FROM producto_compra c WHERE c.codigo_producto = b.codigo_producto) AS codigo_compra, " &
+        "ROW_NUMBER() OVER (PARTITION BY b.idsolicitud ORDER BY b.codigo_producto, b.idalmacen) AS secuencia, (SELECT MAX(pa.descripcion) FROM partida pa WHERE pa.partida = b.partida) AS nombre_partida, " &
         "(SELECT SUM(x.cantidad) FROM compras_orden_detalle x JOIN compras_orden_cabecera y ON y.idorden = x.idorden WHERE x.idsolicitud = b.idsolicitud AND x.codigo_producto = b.codigo_producto AND y.codigo_estado <> '05') AS cantidad_oc_solicitada, " &
         "(SELECT MAX(x.idorden) FROM compras_orden_detalle x WHERE x.idsolicitud = b.idsolicitud AND x.codigo_producto = b.codigo_producto) AS idorden, " &
         "a.numero_solicitud, a.numero_solicitud AS numero_solicitud_doc, a.idauditoria, a.idauditoria AS idauditoria_solicitud, a.area_trabajo, a.titulo_uso, a.fecha_solicitud, a.idproyecto, " &

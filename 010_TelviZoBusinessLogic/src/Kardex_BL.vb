@@ -356,7 +356,8 @@ Public Class Kardex_BL
     End Function
 
     Public Shared Function ListaGuiasCorporativo(ByVal Desde As Object, ByVal Hasta As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla(Cabecera & " AND a.codigo_documento = '005' AND a.fecha >= @d AND a.fecha < @h" & Datos.Filtro(Filtro) & " ORDER BY a.fecha DESC",
+        Return Datos.Tabla("SELECT g.*, g.codigo_documento || LPAD(CAST(g.numero_serie AS varchar(10)), 3, '0') || LPAD(CAST(g.numero_documento AS varchar(20)), 7, '0') AS documento_barra FROM (" &
+                           Cabecera & " AND a.codigo_documento = '005' AND a.fecha >= @d AND a.fecha < @h" & Datos.Filtro(Filtro) & ") g ORDER BY g.fecha DESC",
                            "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
     End Function
 

@@ -23,7 +23,7 @@ Public Class Requerimiento_Kardex_BL
     ''' <summary>Lines with product, pending quantity and the stock of the requirement's warehouse, and what it leaves (StockDisponible, which the fabric requirement checks); the unit also as codigo_unimed and the requirement's idauditoria, which the partes read.</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal IdRequerimiento As Object) As DataTable
         Return Datos.Tabla("SELECT x.*, x.stock - x.cantidad AS ""StockDisponible"" FROM (SELECT rd.idrequerimiento, rd.secuencia, rd.codigo_producto, p.producto, p.codigo_unimed AS unidad_medida, p.codigo_unimed, r.idauditoria, rd.cantidad, rd.cantidad_atendida, " &
-            "rd.cantidad - rd.cantidad_atendida AS cantidad_pendiente, rd.partida, rd.idmaquinaria, " &
+            "rd.cantidad - rd.cantidad_atendida AS cantidad_pendiente, COALESCE(rd.partida, '') AS partida, rd.idmaquinaria, " &
             "COALESCE((SELECT MIN(c.codigo_compra) FROM producto_compra c WHERE c.codigo_producto = rd.codigo_producto), '') AS codigo_compra, COALESCE((SELECT " & Kardex_BL.Stock & " " & Kardex_BL.Movs &
             " AND d.codigo_producto = rd.codigo_producto AND k.idalmacen = r.idalmacen), 0) AS stock FROM requerimiento_kardex_detalle rd " &
             "JOIN requerimiento_kardex r ON r.idrequerimiento = rd.idrequerimiento LEFT JOIN producto p ON p.codigo_producto = rd.codigo_producto " &

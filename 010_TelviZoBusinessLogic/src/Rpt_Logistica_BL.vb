@@ -25,7 +25,8 @@ Public Class Rpt_Logistica_BL
                        "flag_agente_retencion flag_gran_comprador forma_pago importe_descuento_global importe_subtotal_item item lista_almacenes moneda_abreviado moneda_oc numeros_letras " &
                        "obs_det oc_origen partida partida_nombre porc_impuesto precio_unitario producto proveedor proveedor_celular proveedor_contacto proveedor_cuenta " &
                        "proveedor_cuenta_banco proveedor_cuenta_moneda proveedor_direccion proveedor_email proveedor_representante_legal proveedor_representante_ruc proveedor_telefono " &
-                       "referencia ruc solicitante tipo_cambio tipo_compra tipo_documento titulo_uso um usuario_aprobador")
+                       "referencia ruc solicitante tipo_cambio tipo_compra tipo_documento titulo_uso um usuario_aprobador " &
+                       "centro_costo compra_directa criterios_exterior cuenta descripcion_tecnica equipo firma1 firma2 mes_gasto porcentaje_descuento porcentaje_igv proyecto")
     End Function
 
     Public Shared Function Listar_Solicitud() As DataSet

@@ -94,7 +94,7 @@ End Class
 Public Class Rpt_Imprimir_Rotulo
     Inherits ReporteBase
     Public Sub New()
-        Disenar("Rótulo", "", "EMPRESA,GUIA,FECHA_GR,CODIGO_BARRAS,CODIGO_PRODUCTO,PRODUCTO,CANTIDAD")
+        Disenar("Rótulo", "", "EMPRESA,GUIA,FECHA_GR,CODIGO_BARRAS,CODIGO_PADRE,CODIGO_PRODUCTO,PRODUCTO,CANTIDAD")
     End Sub
 End Class
 

@@ -43,6 +43,26 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
+    ''' <summary>Editar on an order of two lines, Imprimir: the approval route (Compra_Orden_BL.rutaAprobacion, sorted by secuencia) is read
+    ''' and the order previews both lines through its type's layout (a foreign one, Orden_Compra_Internacional 5063).</summary>
+    <Fact>
+    Public Sub OrdenDeDosLineasSeImprime()
+        Dim orden As New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
+            .area_trabajo = "1", .Solicitante = "ADMIN", .Local_Exterior = "E", .Detalles = New List(Of Compra_Orden_BE.DetalleBE)}
+        For Each p In {({"1000100001", "JEAN CLASICO AZUL 30"}), ({"1000100002", "JEAN CLASICO NEGRO 32"})}
+            orden.Detalles.Add(New Compra_Orden_BE.DetalleBE With {.Codigo_Producto = p(0), .Descripcion_Articulo = p(1), .Marca = "", .Obs = "", .Cantidad = 2, .Precio_Unitario = 25, .Precio_Total = 50, .Codigo_UniMed = "01", .idalmacen = 1})
+        Next
+        Dim id = Compra_Orden_BL.Nuevo(orden, Nothing, Nothing)
+        Using pantalla As New Tran_Orden_Compra_Edit With {.Id_Registro = id}
+            pantalla.Show()
+            pantalla.Imprimir("N")
+            Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(v) v.Text = "Orden de compra")
+            Assert.Contains("JEAN CLASICO AZUL 30", vista.Controls.OfType(Of TextBox).Single().Text)
+            Assert.Contains("JEAN CLASICO NEGRO 32", vista.Controls.OfType(Of TextBox).Single().Text)
+            vista.Close()
+        End Using
+    End Sub
+
     ''' <summary>Solicitudes > Nuevo with two picked products: the lines keep their purchase code, and the request Grabar saves
     ''' (no state given) is listed among the pending ones with both lines.</summary>
     <Fact>
