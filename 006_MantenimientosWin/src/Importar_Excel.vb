@@ -9,7 +9,7 @@ Imports TelviZo.BusinessLogic
 ''' </summary>
 Public Class Importar_Excel
 
-    Private ReadOnly Columnas As New List(Of KeyValuePair(Of String, Type))
+    Private ReadOnly Columnas As New List(Of DataColumn)
     ''' <summary>The column every row must fill ("" for none).</summary>
     Protected Clave As String = "codigo_producto"
     ''' <summary>When True each row's codigo_producto must exist; its name fills "producto" when the sheet leaves it empty.</summary>
@@ -26,7 +26,8 @@ Public Class Importar_Excel
         Definir()
     End Sub
 
-    ''' <summary>The columns of a product detail: code, name, quantity, price, and the stock/cost columns the caller fills in.</summary>
+    ''' <summary>The columns of a product detail: code, name, quantity, price, the stock/cost columns the caller fills in, and the purchase order and
+    ''' requirement the line serves (0: none), which the caller saves.</summary>
     Protected Overridable Sub Definir()
         Columna("codigo_producto", GetType(String))
         Columna("producto", GetType(String))
@@ -35,10 +36,12 @@ Public Class Importar_Excel
         Columna("stock_fecha", GetType(Decimal))
         Columna("costo_movimiento", GetType(Decimal))
         Columna("costo_movimientod", GetType(Decimal))
+        Columna("idorden", GetType(Integer), 0)
+        Columna("idrequerimiento", GetType(Integer), 0)
     End Sub
 
-    Protected Sub Columna(ByVal Nombre As String, ByVal Tipo As Type)
-        Columnas.Add(New KeyValuePair(Of String, Type)(Nombre, Tipo))
+    Protected Sub Columna(ByVal Nombre As String, ByVal Tipo As Type, Optional ByVal Defecto As Object = Nothing)
+        Columnas.Add(New DataColumn(Nombre, Tipo) With {.DefaultValue = If(Defecto, DBNull.Value)})
     End Sub
 
     Protected Overridable Function Leer(ByVal Archivo As String) As DataTable
@@ -65,7 +68,7 @@ Public Class Importar_Excel
     Protected Function Convertir(ByVal Hoja As DataTable) As DataTable
         Dim TB As New DataTable
         For Each c In Columnas
-            TB.Columns.Add(c.Key, c.Value)
+            TB.Columns.Add(c.ColumnName, c.DataType).DefaultValue = c.DefaultValue
         Next
         For Each dc As DataColumn In Hoja.Columns
             If Not TB.Columns.Contains(dc.ColumnName) Then TB.Columns.Add(dc.ColumnName, GetType(String))

@@ -190,39 +190,6 @@ Partial Public Class ParteEdit
                 colStock.Visible = False
                 colObservaciones.Visible = False
 
-                Dim NewColumn As DataColumn
-                NewColumn = New DataColumn()
-                NewColumn.DataType = System.Type.GetType("System.Int32")
-                NewColumn.ColumnName = "cajas"
-                ' DataColumnCollection.Add throws if a column with the same name already exists.
-                ' This block may run only once per TB.
-                TB.Columns.Add(NewColumn)
-                ' AcceptChanges also marks every row already in TB as Unchanged.
-                TB.AcceptChanges()
-
-                Dim NewColumn2 As DataColumn
-                NewColumn2 = New DataColumn()
-                NewColumn2.DataType = System.Type.GetType("System.Int32")
-                NewColumn2.ColumnName = "botellas"
-                TB.Columns.Add(NewColumn2)
-                TB.AcceptChanges()
-
-
-                Dim NewColumn3 As DataColumn
-                NewColumn3 = New DataColumn()
-                NewColumn3.DataType = System.Type.GetType("System.String")
-                NewColumn3.ColumnName = "codigo_botella"
-                TB.Columns.Add(NewColumn3)
-                TB.AcceptChanges()
-
-
-                Dim NewColumn4 As DataColumn
-                NewColumn4 = New DataColumn()
-                NewColumn4.DataType = System.Type.GetType("System.String")
-                NewColumn4.ColumnName = "codigo_caja"
-                TB.Columns.Add(NewColumn4)
-                TB.AcceptChanges()
-
                 ' The stock box and bottle columns appear only on a new "005" document (IdRegistro
                 ' 0).
                 If Codigo_Documento = "005" And IdRegistro = 0 Then

@@ -488,6 +488,70 @@ Public Class PantallasComprasInventarioTests
         Next
     End Sub
 
+    ''' <summary>Mov. Internos (199) and Partes de Salida (206, as it runs under Talratro, its credential 111), Nuevo in ALMACEN PRINCIPAL, an AJUSTE POR
+    ''' INVENTARIO (SALIDA) whose lines are brought in by Importar from a sheet of codigo_producto and cantidad (two rows): Grabar, answered Sí, saves
+    ''' the parte with both lines, and the screen, opened and opened again on the saved parte, shows them with no Error (issue 192).</summary>
+    <Fact>
+    Public Sub ParteConLineasImportadasSeGraba()
+        Dim hoja = IO.Path.Combine(IO.Path.GetTempPath(), "parte" & Now.Ticks & ".xlsx")
+        Dim filas As New DataTable
+        filas.Columns.Add("codigo_producto") : filas.Columns.Add("cantidad")
+        filas.Rows.Add("2000100001", "3") : filas.Rows.Add("1000100002", "2")
+        Using g As New DevExpress.XtraGrid.GridControl With {.MainView = New DevExpress.XtraGrid.Views.Grid.GridView, .DataSource = filas}
+            g.ExportToXlsx(hoja)
+        End Using
+        ' the import dialog's Abrir (once) on the sheet typed into the file dialog it opens, then its Aceptar
+        Dim abierto = False
+        Dim importar As EventHandler = Sub(s, e)
+                                           For Each f In Application.OpenForms.OfType(Of Importar_Excel).Where(Function(x) Not abierto).ToList()
+                                               abierto = True
+                                               f.Abrir()
+                                               f.Aceptar()
+                                               If CStr(f.Tag) <> "1" Then f.Salir()
+                                           Next
+                                       End Sub
+        Dim archivo As EventHandler = Sub(s, e)
+                                          For Each f In Application.OpenForms.OfType(Of Importar_Excel).ToList()
+                                              Dim d As FileDialog = Ctl(f, "OpenFileDialog1")
+                                              Dim campo = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d)
+                                              If Not CType(campo("form"), Form).Visible Then Continue For
+                                              CType(campo("fileNameComboBox"), ComboBox).Text = hoja
+                                              CType(campo("openSaveButton"), Button).PerformClick()
+                                          Next
+                                      End Sub
+        Dim credencial = General.CredencialSistema
+        Try
+            For Each caso In {(credencial, Function() CType(New ParteEditMovInternos With {.IdRegistro = 0, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 1}, Form)),
+                              (General.eCredencial.Talratro, Function() CType(New ParteEdit With {.IdRegistro = 0, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 2}, Form))}
+                General.CredencialSistema = caso.Item1
+                Dim id = 0, antes = Errores()
+                abierto = False
+                Using pantalla = caso.Item2(), t1 As New Timer With {.Interval = 200}, t2 As New Timer With {.Interval = 200}
+                    AddHandler t1.Tick, importar
+                    AddHandler t2.Tick, archivo
+                    t1.Start() : t2.Start()
+                    pantalla.Show()
+                    Ctl(pantalla, "cbMovimiento").EditValue = 6
+                    Ctl(pantalla, "btnImportar").PerformClick()
+                    t1.Stop() : t2.Stop()
+                    Confirmando(Sub() CallByName(pantalla, "Grabar", CallType.Method))
+                    id = CInt(CallByName(pantalla, "IdRegistro", CallType.Get))
+                    Assert.Equal(2, CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Count)   ' the saved parte, opened again, shows its lines
+                End Using
+                Try
+                    Assert.Empty(Errores().Except(antes))
+                    Assert.Equal("1000100002 2.0000;2000100001 3.0000", Convert.ToString(Ejecutar("SELECT string_agg(d.codigo_producto || ' ' || d.cantidad, ';' ORDER BY d.codigo_producto) " &
+                                                                                      "FROM detalle_kardex d JOIN kardex k ON k.idkardex = d.idkardex WHERE k.idkardex = @k AND k.idalmacen = 1", "@k", id)))
+                Finally
+                    If id > 0 Then Kardex_BL.eliminar(id)
+                End Try
+            Next
+        Finally
+            General.CredencialSistema = credencial
+            IO.File.Delete(hoja)
+        End Try
+    End Sub
+
     ''' <summary>A transfer of the quantity of 6000100002 from ALMACEN PRINCIPAL to CD TELAS, saved as ParteEdit saves it: its exit's id.</summary>
     Private Shared Function Transferencia(cantidad As Decimal) As Integer
         Return Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = 510, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D,
