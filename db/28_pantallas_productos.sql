@@ -38,6 +38,12 @@ VALUES (280701, 2807, 'CLASICO', 'CL', '01'), (280702, 2807, 'SLIM', 'SL', '01')
     (280801, 2808, 'BASICOS', 'BA', '01'), (280802, 2808, 'CASUAL', 'CA', '01'), (280803, 2808, 'FORMAL', 'FO', '01'),
     (280901, 2809, 'S', 'S', '01'), (280902, 2809, 'M', 'M', '01'), (280903, 2809, 'L', 'L', '01'), (280904, 2809, 'XL', 'XL', '01')
 ON CONFLICT DO NOTHING;
+-- The origin and purchase type of ProductoBA and ProductoTerminadoEdit ('HECHO EN', 'TIPO COMPRA'): ProductoBA reads a plan line
+-- made in Peru (896) as LOCAL (915), any other as imported (916).
+INSERT INTO mb_demo.caracteristica (idcaracteristica, caracteristica, identificador, flag_planificacion, codigo_estado)
+VALUES (2810, 'HECHO EN', 'HECHO EN', 'N', '01'), (2811, 'TIPO COMPRA', 'TIPO COMPRA', 'N', '01') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.caracteristica_item (iditem, idcaracteristica, item, abreviado, codigo_estado)
+VALUES (896, 2810, 'PERU', 'PE', '01'), (915, 2811, 'LOCAL', 'LOC', '01'), (916, 2811, 'IMPORTADO', 'IMP', '01') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.familia_categoria (idcategoria, categoria, abreviado, secuencia_categoria, flag_categoria_comercial, idsegmento_sunat)
 VALUES (3, 'TELAS', '30', 30, 'N', 1), (4, 'HILADO', '40', 40, 'N', 1)
 ON CONFLICT DO NOTHING;

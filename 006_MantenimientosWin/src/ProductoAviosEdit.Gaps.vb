@@ -77,7 +77,7 @@ Partial Public Class ProductoAviosEdit
             BE.Flag_Percepcion = chPercepcion.EditValue
             BE.Flag_No_Kardex = chNoKardex.EditValue
             BE.Codigo_Marca = Val(CStr(cbMarca.EditValue))
-            BE.Tipo_Producto = cbTipoProducto.EditValue
+            BE.Tipo_Producto = cboTipoProducto.EditValue
             BE.Codigo_Barras = txtCodBarras.EditValue
             BE.Flag_planificacion = chkPlanificacion.EditValue
             BE.Flag_maquinaria = chkMaquinaria.EditValue

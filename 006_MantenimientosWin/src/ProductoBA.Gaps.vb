@@ -20,6 +20,17 @@ Imports Utils
 ' Methods this screen calls, as its twin ProductoTerminadoEdit has them.
 Partial Public Class ProductoBA
 
+    ''' <summary>The size runs ("S-M-L" ...) already in the plan, for the sizes editor, whose value is the run itself.</summary>
+    Public Sub LLenarTallas()
+        Dim tb As New DataTable
+        tb.Columns.Add("idtallas", GetType(String))
+        tb.Columns.Add("tallas", GetType(String))
+        For Each t As String In (From r As DataRow In TBCodigos.Select() Where r("tallas").ToString <> "" Select s = r("tallas").ToString Distinct)
+            tb.Rows.Add(t, t)
+        Next
+        cbTallas.Properties.DataSource = tb
+    End Sub
+
     Public Sub Cargar_Linea()
         Try
             cbLinea.Properties.DataSource = Nothing
@@ -145,19 +156,7 @@ Partial Public Class ProductoBA
             resultado = True
         End If
 
-        ' This runs even when the category check above failed. It expects the selected category to
-        ' have a row in TB_Categoria.
-        Dim filaCategoria As DataRow() = TB_Categoria.Select("idcategoria = " & cbCategoria.EditValue)
-        If filaCategoria(0)("flag_categoria_comercial") = "S" Then
-            ' Commercial categories are rejected while the GENERO characteristic still holds item
-            ' 1408.
-            Dim TBCaracteristicas2 As DataRow() = TBCaracteristicas.Select("caracteristica='GENERO' And idItem=1408")
-            If TBCaracteristicas2.Length = 1 Then
-                AlertControl1.Show(Me, "Denegado", "Debe ingresar un Genero Valido.", "", My.Resources.problema)
-                resultado = True
-            End If
-        End If
-
+        ' A plan line carries no characteristics (this screen has no GENERO to check, unlike its twin).
 
         Return resultado
     End Function

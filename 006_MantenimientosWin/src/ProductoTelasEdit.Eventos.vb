@@ -109,7 +109,7 @@ Partial Public Class ProductoTelasEdit
         cbSubLinea.EditValue = p.Idsublinea
         cbMarca.EditValue = p.Codigo_Marca
         cbUnidadMedida.EditValue = p.Codigo_UniMed
-        cbTipoProducto.EditValue = p.Tipo_Producto
+        cboTipoProducto.EditValue = p.Tipo_Producto
         txtProducto.EditValue = p.Producto
         txtGenerico.EditValue = p.Codigo_Producto
         ' its supplier and season, whose abbreviations go into the codes of its new colours

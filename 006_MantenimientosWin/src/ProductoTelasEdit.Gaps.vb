@@ -35,7 +35,7 @@ Partial Public Class ProductoTelasEdit
             BE.Idpersona = cboProveedor.Codigo
 
             BE.Secuencia_Producto = Secuencia_Producto
-            BE.Tipo_Producto = cbTipoProducto.EditValue
+            BE.Tipo_Producto = cboTipoProducto.EditValue
 
             'codigos registrados
             Dim loc_lista_codigos As New List(Of Producto_BE.HijosBE)

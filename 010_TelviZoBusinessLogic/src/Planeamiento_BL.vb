@@ -3,10 +3,18 @@
 Public Class Planeamiento_BL
 
     Private Const Lineas As String = "SELECT a.*, a.descripcion AS descripcion_ba, a.fase AS idfase, c.canal, m.marca, p.persona AS ""Cliente"", e.estado, t.temporada, fc.categoria, li.linea, FALSE AS ok, " &
-        "a.costo_unit_local_plan * a.unidades AS costoplanificado, a.costo_unit_local_neg * a.unidades AS costonegociado FROM plan_ba a LEFT JOIN canal c ON c.idcanal = a.idcanal " &
+        "a.costo_unit_local_plan * a.unidades AS costoplanificado, a.costo_unit_local_neg * a.unidades AS costonegociado, sc.item AS subcategoria, sl.sublinea, mt.item AS material, " &
+        "pr.persona AS proveedor, tp.item AS tipo, co.item AS color, al.almacen FROM plan_ba a LEFT JOIN canal c ON c.idcanal = a.idcanal " &
         "LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN persona p ON p.idpersona = a.idcliente LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
         "LEFT JOIN temporada t ON t.codigotemporada = a.idtemporada LEFT JOIN familia_categoria fc ON fc.idcategoria = a.idcategoria " &
-        "LEFT JOIN familia_linea li ON li.idcategoria = a.idcategoria AND li.idlinea = a.idlinea WHERE a.codigo_estado <> '05'"
+        "LEFT JOIN familia_linea li ON li.idcategoria = a.idcategoria AND li.idlinea = a.idlinea LEFT JOIN caracteristica_item sc ON sc.iditem = a.idsubcategoria " &
+        "LEFT JOIN familia_sublinea sl ON sl.idcategoria = a.idcategoria AND sl.idlinea = a.idlinea AND sl.idsublinea = a.idsublinea LEFT JOIN caracteristica_item mt ON mt.iditem = a.idmaterial " &
+        "LEFT JOIN persona pr ON pr.idpersona = a.idproveedor LEFT JOIN caracteristica_item tp ON tp.iditem = a.idtipotrabajo LEFT JOIN caracteristica_item co ON co.iditem = a.idcolor " &
+        "LEFT JOIN almacen al ON al.idalmacen = a.idalmacen WHERE a.codigo_estado <> '05'"
+
+    ''' <summary>The month a line's goods reach the stores (idmes_activacion), named as Planeamiento_BA's month editor names it.</summary>
+    Private Const Meses As String = " LEFT JOIN (VALUES (1, 'ENERO'), (2, 'FEBRERO'), (3, 'MARZO'), (4, 'ABRIL'), (5, 'MAYO'), (6, 'JUNIO'), (7, 'JULIO'), (8, 'AGOSTO'), " &
+        "(9, 'SETIEMBRE'), (10, 'OCTUBRE'), (11, 'NOVIEMBRE'), (12, 'DICIEMBRE')) ms (idmes, mes_activacion) ON ms.idmes = a.idmes_activacion"
 
     ''' <summary>Plans of the brand (by its name; "" for all) that overlap the period, one row each, with the phase open in it
     ''' (idfase/fase: the highest phase in state 01; 1 before any).</summary>
@@ -66,20 +74,31 @@ Public Class Planeamiento_BL
                            " GROUP BY a.fase ORDER BY a.fase")
     End Function
 
+    ''' <summary>Each line of Dashboard BA's follow-up: its plan, channel, phase, collection, style and colour; its units; the units
+    ''' ordered (purchase orders not voided) and received (entries) of the style's products; its budgeted and adjusted cost.</summary>
     Public Function TraerSeguimientoBA(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.idplan_ba, a.codigo_padre, a.nombre_estilo, a.unidades AS cantsolicitada, COALESCE((SELECT SUM(d.cantidad) FROM detalle_kardex d JOIN kardex k " &
+        Return Datos.Tabla("SELECT a.idplan_ba, a.idplan, pl.titulo, c.canal, a.fase, a.coleccion, a.codigo_padre, a.nombre_estilo, co.item AS color, a.unds_totales, " &
+            "COALESCE((SELECT SUM(d.cantidad) FROM compras_orden_detalle d JOIN compras_orden_cabecera o ON o.idorden = d.idorden JOIN producto p ON p.codigo_producto = d.codigo_producto " &
+            "WHERE p.codigo_padre = a.codigo_padre AND o.codigo_estado <> '05'), 0) AS cant_orden, COALESCE((SELECT SUM(d.cantidad) FROM detalle_kardex d JOIN kardex k " &
             "ON k.idkardex = d.idkardex JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE p.codigo_padre = a.codigo_padre AND k.tipo_movimiento = 'E' AND k.codigo_estado <> '05'), 0) " &
-            "AS cantatendida FROM plan_ba a WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " ORDER BY a.idplan_ba")
+            "AS cant_atendida, a.costo_unit_local_plan * a.unds_totales AS costospresupuesto, COALESCE(NULLIF(a.costo_unit_local_neg, 0), a.costo_unit_local_plan) * a.unds_totales AS ajustado " &
+            "FROM plan_ba a JOIN plan pl ON pl.idplan = a.idplan LEFT JOIN canal c ON c.idcanal = a.idcanal LEFT JOIN caracteristica_item co ON co.iditem = a.idcolor " &
+            "WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " ORDER BY a.idplan_ba")
     End Function
 
+    ''' <summary>Dashboard BA's budget: the plan's units and adjusted costs (negotiated where there is one, else planned) by origin and month.</summary>
     Public Function TraerpresupuestoBA(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.idcanal, c.canal, SUM(a.costo_unit_local_plan * a.unidades) AS costospresupuesto, SUM(a.vta_retail) AS vta_retail, SUM(a.contribucion) AS contribucion " &
-            "FROM plan_ba a LEFT JOIN canal c ON c.idcanal = a.idcanal WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " GROUP BY a.idcanal, c.canal ORDER BY c.canal")
+        Return Datos.Tabla("SELECT a.idplan, pl.titulo, a.origen, a.idmes_activacion AS idmes, ms.mes_activacion, SUM(a.unds_totales) AS unid_plan, " &
+            "SUM(COALESCE(NULLIF(a.costo_fob_me_neg, 0), a.costo_fob_me_plan) * a.unds_totales) AS costo_fob_me_ajus, " &
+            "SUM(COALESCE(NULLIF(a.costo_unit_local_neg, 0), a.costo_unit_local_plan) * a.unds_totales) AS costo_unit_local_ajus FROM plan_ba a JOIN plan pl ON pl.idplan = a.idplan" & Meses &
+            " WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " GROUP BY a.idplan, pl.titulo, a.origen, a.idmes_activacion, ms.mes_activacion ORDER BY a.idplan, a.idmes_activacion, a.origen")
     End Function
 
+    ''' <summary>Dashboard BA's chart: the adjusted purchase costs and the store sales (vta_retail) by month.</summary>
     Public Function TraerResumenBA(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.fase, SUM(a.unidades) AS unidades, SUM(a.costo_unit_local_plan * a.unidades) AS costoplanificado, SUM(a.costo_unit_local_neg * a.unidades) AS costonegociado, " &
-            "SUM(a.vta_retail) AS vta_retail FROM plan_ba a WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " GROUP BY a.fase ORDER BY a.fase")
+        Return Datos.Tabla("SELECT a.idmes_activacion AS idmes, ms.mes_activacion, SUM(COALESCE(NULLIF(a.costo_fob_me_neg, 0), a.costo_fob_me_plan) * a.unds_totales) AS costo_fob_me_ajus, " &
+            "SUM(COALESCE(NULLIF(a.costo_unit_local_neg, 0), a.costo_unit_local_plan) * a.unds_totales) AS costo_unit_local_ajus, SUM(a.vta_retail) AS venta_tda FROM plan_ba a" & Meses &
+            " WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " GROUP BY a.idmes_activacion, ms.mes_activacion ORDER BY a.idmes_activacion")
     End Function
 
     ''' <summary>Adds every line of the table to the plan (the columns that plan_ba has). No lines (the new phase of a plan built

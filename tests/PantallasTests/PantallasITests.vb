@@ -155,4 +155,62 @@ Public Class PantallasITests
         End Try
     End Sub
 
+    ''' <summary>Issue 196: a plan line opened in ProductoBA (Planeamiento_BA's double-click) is given its brand, sizes, curve, supplier, season
+    ''' and purchase type; the plan saved and the line opened again, ProductoBA shows them (the line held none of ProductoBA's columns).</summary>
+    <Fact>
+    Public Sub PlaneamientoBALineaEditadaEnProductoBAReabreConSusDatos()
+        Dim plan = CInt(Ejecutar("INSERT INTO plan (titulo, tipo_plan, codigo_estado) VALUES ('PLAN BA 196', 'R', '01') RETURNING idplan"))
+        Ejecutar("INSERT INTO plan_ba (idplan, fase, nombre_estilo, tallas, idcategoria, idlinea, idsublinea) VALUES (@p, 1, 'ESTILO UNO', 'S-M-L', 1, 1, 1), " &
+                 "(@p, 1, 'ESTILO DOS', NULL, 1, 1, 1)", "@p", plan)
+        Dim linea = CInt(Ejecutar("SELECT MAX(idplan_ba) FROM plan_ba WHERE idplan = @p", "@p", plan))
+        Try
+            EnProductoBA(plan, linea, Sub(f)
+                                          Ctl(f, "cboTemporada").Codigo = "8"
+                                          Ctl(f, "cbMarca").EditValue = 1
+                                          Ctl(f, "cbTallas").EditValue = "S-M-L"
+                                          Ctl(f, "txtCurva").EditValue = "1-2-1"
+                                          Ctl(f, "cboProveedor").Codigo = "2"
+                                          Ctl(f, "cboHecho").Codigo = "896"
+                                          Ctl(f, "cboTipoCompra").Codigo = "915"
+                                          If CStr(Ctl(f, "txtSecuencia").EditValue) = "" Then Ctl(f, "txtSecuencia").EditValue = "001"
+                                          Ctl(f, "btnGrabar").PerformClick()
+                                      End Sub, True)
+            Dim visto As String = Nothing
+            EnProductoBA(plan, linea, Sub(f)
+                                          visto = String.Join("|", Ctl(f, "cbMarca").EditValue, Ctl(f, "cbTallas").Text, Ctl(f, "txtCurva").EditValue, Ctl(f, "cboProveedor").Codigo,
+                                                              Ctl(f, "cboTemporada").Codigo, Ctl(f, "cboTipoCompra").Codigo)
+                                      End Sub, False)
+            Assert.Equal("1|S-M-L|1-2-1|2|8|915", visto)
+        Finally
+            Ejecutar("DELETE FROM plan_ba WHERE idplan = @p", "@p", plan)
+            Ejecutar("DELETE FROM plan WHERE idplan = @p", "@p", plan)
+        End Try
+    End Sub
+
+    ''' <summary>Opens the plan as PlanLista's Editar Fase opens a sheet's plan, double-clicks the line and, once ProductoBA shows, hands it to
+    ''' accion; with grabar, the plan is saved after.</summary>
+    Private Shared Sub EnProductoBA(plan As Integer, linea As Integer, accion As Action(Of ProductoBA), grabar As Boolean)
+        Dim enDialogo As EventHandler = Nothing
+        enDialogo = Sub(s, e)
+                        Dim f = Application.OpenForms.OfType(Of ProductoBA)().FirstOrDefault()
+                        If f Is Nothing OrElse Not f.Visible Then Exit Sub
+                        RemoveHandler Application.Idle, enDialogo
+                        accion(f)
+                        If f.Visible Then f.Close()   ' as Salir, once read (or when Grabar refused)
+                    End Sub
+        Try
+            Using pantalla As New Planeamiento_BA With {.IdPlan = plan, .NroFase = 1, .Roles = "BRAND MANAGER BA", .EsEdicion = "S", .esImportacionDesdeExcel = "S", .tipoEdicion = "F"}
+                pantalla.Show()
+                Dim vista = Ctl(pantalla, "gvDetalle")
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idplan_ba")) = linea)
+                AddHandler Application.Idle, enDialogo
+                Dim tabla = DirectCast(Ctl(pantalla, "gcDetalle"), Control).Controls.OfType(Of DataGridView)().Single()
+                GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tabla, {EventArgs.Empty})
+                If grabar Then pantalla.Grabar()
+            End Using
+        Finally
+            RemoveHandler Application.Idle, enDialogo
+        End Try
+    End Sub
+
 End Class
