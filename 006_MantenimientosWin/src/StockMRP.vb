@@ -222,6 +222,11 @@ Public Class StockMRP
             drDetalle("importe_total") = 0
             drDetalle("codigo_estado") = "01"
             drDetalle("flag_inafecto") = "N"
+            ' Brand, observation and reference price start empty and delivery today, as Solicitud_Edit's Agregar gives a line; Grabar reads them.
+            drDetalle("marca") = ""
+            drDetalle("obs_item") = ""
+            drDetalle("precio_referencial") = 0
+            drDetalle("fecha_entrega") = Now
             dtDetalle.Rows.Add(drDetalle)
         Next
         Dim frm As New Solicitud_Edit
