@@ -10,6 +10,12 @@ INSERT INTO mb_demo.ubigeo (codigo_ubigeo, codigo_ubigeo_real, ubigeo, codigo_pa
     (340101, '040101', 'AREQUIPA', 167, 3), (350101, '150101', 'LIMA', 167, 3), (350122, '150122', 'MIRAFLORES', 167, 3),
     (350131, '150131', 'SAN ISIDRO', 167, 3)
 ON CONFLICT DO NOTHING;
+-- The department 08 (CUSCO), whose provinces and districts Clientes > Datos Complementarios offers.
+INSERT INTO mb_demo.ubigeo (codigo_ubigeo, codigo_ubigeo_real, ubigeo, codigo_pais, tipo_ubigeo) VALUES
+    (1080, '08', 'CUSCO', 167, 1), (2801, '0801', 'CUSCO', 167, 2), (2813, '0813', 'URUBAMBA', 167, 2),
+    (380101, '080101', 'CUSCO', 167, 3), (380104, '080104', 'SAN JERONIMO', 167, 3), (380105, '080105', 'SAN SEBASTIAN', 167, 3),
+    (380108, '080108', 'WANCHAQ', 167, 3), (381301, '081301', 'URUBAMBA', 167, 3), (381306, '081306', 'OLLANTAYTAMBO', 167, 3)
+ON CONFLICT DO NOTHING;
 
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
     (4, 'codigo_vendedor', 'vendedor', 'Vendedores', 'SELECT a.codigo_vendedor, a.vendedor, a.vendedor AS persona, a.documento_identidad AS numero_identidad, NULLIF(a.idpersona, 0) AS idpersona, (SELECT MIN(t.tipo) FROM persona_tipo t WHERE t.idpersona = a.idpersona) AS tipo_persona, a.abreviado, a.direccion, a.telefono FROM vendedor a WHERE a.codigo_estado = ''01'''),

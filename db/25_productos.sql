@@ -140,6 +140,10 @@ INSERT INTO mb_demo.producto (codigo_producto, producto, nombre_producto, abrevi
     VALUES ('3000100001', 'AGUA MINERAL 625 ML', 'AGUA MINERAL', 'AGUA 625', '05', 2, 1, 1, 2, '7750000000042', 1, 'CALZADO', 'ZAPATILLAS', 'URBANAS', 'GENERICA',
     'BOTELLA', 'NACIONAL', 12, 1.5, 2.50);
 INSERT INTO mb_demo.producto_caracteristica (codigo_producto, idcaracteristica, iditem) VALUES ('1000100001', 17, 1), ('1000100001', 18, 3), ('1000100002', 17, 2), ('1000100002', 18, 4);
+-- The jeans' season (VERANO) also as the item of the characteristic TEMPORADAS, the season the product screens save and that the
+-- promotions' Temporadas and the point of sale's product finder (busqueda_producto.temporadaiditem) compare.
+INSERT INTO mb_demo.producto_caracteristica (codigo_producto, idcaracteristica, iditem) VALUES ('10001000', 33, 8), ('1000100001', 33, 8), ('1000100002', 33, 8)
+ON CONFLICT DO NOTHING;
 -- The demo's opening stock: 1,000 units of each product sold at the registers, in the main warehouse and the store, as one opening
 -- entry each (kardex) and their running balances (almacen_saldo), which the registers' stock checks read.
 WITH k AS (INSERT INTO mb_demo.kardex (idempresa, idalmacen, codigo_documento, fecha, idmovimiento, tipo_movimiento, nombre, codigo_moneda, tipo_cambio_almacen, glosa, codigo_estado)

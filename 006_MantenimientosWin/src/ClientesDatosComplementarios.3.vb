@@ -120,8 +120,9 @@ Partial Public Class ClientesDatosComplementarios
         cboCanal.Codigo = BEDistribucion.IdCanal
         cboTipoCliente.Codigo = BEDistribucion.IdTipoCliente
         cboTipoNegocio.Codigo = BEDistribucion.IdTipoNegocio
-        cboUbigeo1.Codigo = BEDistribucion.Idpronvincia 'Provincia
-        cboUbigeo2.Codigo = BEDistribucion.Iddistrito 'Distrito
+        ' The province and district are kept as numbers: their ubigeo codes (0801, 080101) take back their leading zeros.
+        cboUbigeo1.Codigo = Format(BEDistribucion.Idpronvincia, "0000") 'Provincia
+        cboUbigeo2.Codigo = Format(BEDistribucion.Iddistrito, "000000") 'Distrito
         txtDepartamento.EditValue = BEDistribucion.Departamento
         txtLocalidad.EditValue = BEDistribucion.Localidad
         diasVisita = BEDistribucion.DiasVisita

@@ -184,6 +184,15 @@ Partial Public Class HD_ClienteEdit
         Cargar_Tipo_Persona()
     End Sub
 
+    ' The panel's Per. Juridica / Per. Natural buttons switch the bar's check (ClienteEdit's cmdPerJuridica_Click / cmdPerNatural_Click).
+    Private Sub cmdPerJuridica_Click(sender As Object, e As EventArgs) Handles cmdPerJuridica.Click
+        btnPerJuridica.Checked = True
+    End Sub
+
+    Private Sub cmdPerNatural_Click(sender As Object, e As EventArgs) Handles cmdPerNatural.Click
+        btnPerJuridica.Checked = False
+    End Sub
+
     Private Sub btnBuscarRuc_Click(sender As Object, e As EventArgs) Handles btnBuscarRuc.Click
         Try
             If CStr(txtNroDoc.EditValue).Length <> 11 Then

@@ -62,8 +62,9 @@ Partial Public Class MotorPromocionesEdit
             Return True
         End If
 
-        ' A null IDPRODUCTO also fails here, because DBNull.Value.ToString gives an empty string.
-        If TBProductos.AsEnumerable.Where(Function(DG As DataRow) DG("IDPRODUCTO").ToString = "").Any = True Then
+        ' A code with no product has no PRODUCTO (null, whose ToString is an empty string): the picker, a typed code and the import
+        ' fill it only for a product found.
+        If TBProductos.AsEnumerable.Where(Function(DG As DataRow) DG("PRODUCTO").ToString = "").Any = True Then
             AlertControl1.Show(Me, "Denegado",
                                          "Existen Códigos de Producto no válidos",
                                          "",
@@ -75,7 +76,7 @@ Partial Public Class MotorPromocionesEdit
             Return True
         End If
 
-        If TBProductosLN.AsEnumerable.Where(Function(DG As DataRow) DG("IDPRODUCTO").ToString = "").Any = True Then
+        If TBProductosLN.AsEnumerable.Where(Function(DG As DataRow) DG("PRODUCTO").ToString = "").Any = True Then
             AlertControl1.Show(Me, "Denegado",
                                          "Existen Códigos de Producto no válidos",
                                          "",

@@ -300,7 +300,7 @@ Partial Public Class MotorPromocionesEdit
                 ' A product already in the list by CODIGO_PRODUCTO is skipped, so picking it again
                 ' adds nothing.
                 If TBProductos.AsEnumerable.Where(Function(du) (du("CODIGO_PRODUCTO") = fila("codigo_producto"))).Count = 0 Then
-                    TBProductos.Rows.Add(Id, fila("codigo_producto"), fila("producto"), False)
+                    TBProductos.Rows.Add(Id, fila("codigo_producto"), fila("producto"), DBNull.Value, 0, 0, DBNull.Value, False)
                 End If
             Next
         End If
@@ -411,11 +411,11 @@ Partial Public Class MotorPromocionesEdit
             For Each fila As DataRow In filostmp
 
                 If chkFlagListaPrecio.EditValue = "L" Then
-                    nuevFilaTemp = TBProductos.Rows.Add(Id, fila("CODIGO_PRODUCTO"), DBNull.Value, 0, fila("DESCUENTO"), 0, True)
+                    nuevFilaTemp = TBProductos.Rows.Add(Id, fila("CODIGO_PRODUCTO"), DBNull.Value, 0, fila("DESCUENTO"), 0, DBNull.Value, True)
                 ElseIf chkFlagPrecioOferta.EditValue = "O" Then
-                    nuevFilaTemp = TBProductos.Rows.Add(Id, fila("CODIGO_PRODUCTO"), DBNull.Value, 0, 0, fila("PRECIO_OFERTA"), True)
+                    nuevFilaTemp = TBProductos.Rows.Add(Id, fila("CODIGO_PRODUCTO"), DBNull.Value, 0, 0, fila("PRECIO_OFERTA"), DBNull.Value, True)
                 Else
-                    nuevFilaTemp = TBProductos.Rows.Add(Id, fila("CODIGO_PRODUCTO"), DBNull.Value, 0, 0, 0, True)
+                    nuevFilaTemp = TBProductos.Rows.Add(Id, fila("CODIGO_PRODUCTO"), DBNull.Value, 0, 0, 0, DBNull.Value, True)
                 End If
 
                 Dim promProducto = Producto_BL.ObtenerLight(fila("CODIGO_PRODUCTO"))

@@ -14,16 +14,17 @@ Public Class Excel_BL
         Return Leer(Archivo)
     End Function
 
+    ' The promotions' import wizard (MotorPromocionesImportar) asks for sheets without titles, columns in its order.
     Public Shared Function MotorPromocionesDNI(ByVal Archivo As Object) As DataTable
-        Return Leer(Archivo)
+        Return Leer(Archivo, "DNI")
     End Function
 
     Public Shared Function MotorPromocionesProducto(ByVal Archivo As Object) As DataTable
-        Return Leer(Archivo)
+        Return Leer(Archivo, "CODIGO_PRODUCTO", "DESCUENTO", "PRECIO_OFERTA")
     End Function
 
     Public Shared Function MotorPromocionesProductoCombos(ByVal Archivo As Object) As DataTable
-        Return Leer(Archivo)
+        Return Leer(Archivo, "CODIGO_PRODUCTO1", "CODIGO_PRODUCTO2", "CODIGO_PRODUCTO3", "CODIGO_PRODUCTO4", "PRECIO_OFERTA")
     End Function
 
     Public Shared Function pedidosTortevex(ByVal Archivo As Object) As DataTable
@@ -37,9 +38,13 @@ Public Class Excel_BL
     Private Shared ReadOnly Ns As XNamespace = "http://schemas.openxmlformats.org/spreadsheetml/2006/main"
     Private Shared ReadOnly NsRel As XNamespace = "http://schemas.openxmlformats.org/officeDocument/2006/relationships"
 
-    Private Shared Function Leer(ByVal Archivo As Object) As DataTable
+    ''' <summary>Nombres, when given, name the columns of a sheet without titles: its first row is data.</summary>
+    Private Shared Function Leer(ByVal Archivo As Object, ByVal ParamArray Nombres As String()) As DataTable
         Dim ruta = CStr(Archivo)
         Dim dt As New DataTable
+        For Each n In Nombres
+            dt.Columns.Add(n, GetType(String))
+        Next
         If Path.GetExtension(ruta).ToLower() = ".xls" Then
             Using s = File.OpenRead(ruta), rd = ExcelDataReader.ExcelReaderFactory.CreateBinaryReader(s)
                 While rd.Read()
@@ -71,7 +76,7 @@ Public Class Excel_BL
             Dim id = hoja.Attribute(NsRel + "id").Value
             Dim destino = Cargar(zip.GetEntry("xl/_rels/workbook.xml.rels")).Root.Elements().First(Function(r) r.Attribute("Id").Value = id).Attribute("Target").Value
             Dim parte = If(destino.StartsWith("/"), destino.Substring(1), "xl/" & destino)
-            Dim primera = True
+            Dim primera = Nombres.Length = 0
             For Each fila In Cargar(zip.GetEntry(parte)).Descendants(Ns + "row")
                 Dim valores As New Dictionary(Of Integer, String)
                 Dim n = -1

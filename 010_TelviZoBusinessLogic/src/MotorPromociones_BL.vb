@@ -107,7 +107,7 @@ Public Class MotorPromociones_BL
 
     Public Function TraerProductos(ByVal IdMotor As Object) As DataTable
         Return Datos.Tabla("SELECT x.idmotor AS IDMOTOR, x.codigo_producto AS CODIGO_PRODUCTO, p.producto AS PRODUCTO, x.tipo_promocion AS TIPO_PROMOCION, x.descuento AS DESCUENTO, " &
-                           "x.precio_oferta AS PRECIO_OFERTA FROM motor_promocion_producto x LEFT JOIN producto p ON p.codigo_producto = x.codigo_producto WHERE x.idmotor = @id AND x.lista = 'B' " &
+                           "x.precio_oferta AS PRECIO_OFERTA, p.coleccion AS COLECCION FROM motor_promocion_producto x LEFT JOIN producto p ON p.codigo_producto = x.codigo_producto WHERE x.idmotor = @id AND x.lista = 'B' " &
                            "ORDER BY x.codigo_producto", "@id", Id(IdMotor))
     End Function
 

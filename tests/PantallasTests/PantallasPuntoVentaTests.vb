@@ -1,4 +1,4 @@
-Imports System.IO
+﻿Imports System.IO
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
 
@@ -202,6 +202,42 @@ Public Class PantallasPuntoVentaTests
             Ejecutar("DELETE FROM almacen_saldo WHERE codigo_producto = @c", "@c", producto)
             Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", "@c", producto)
             Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", producto)
+        End Try
+    End Sub
+
+    ''' <summary>A promotion of the season VERANO as Motor de Promociones offers it (its Temporadas: the items of the characteristic TEMPORADAS)
+    ''' gives its discount in the Ecuador quick sale to the seeded jeans of that season.</summary>
+    <Fact>
+    Public Sub Venta_rapida_EC_descuenta_la_promocion_de_temporada_a_los_jeans_de_verano()
+        Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL
+        Dim verano = CInt(Ejecutar("SELECT i.iditem FROM caracteristica c JOIN caracteristica_item i ON i.idcaracteristica = c.idcaracteristica WHERE c.identificador = 'TEMPORADAS' AND i.item = 'VERANO'"))
+        Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = "VERANO PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01",
+            .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1), .PORC_DESCUENTO_MINIMO = 20}
+        Dim Parametros = BL.TraerParametros(0)
+        Dim p = Parametros.NewRow()
+        p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_TEMPORADAS") = "S"
+        Parametros.Rows.Add(p)
+        Dim Temporadas = BL.TraerParametrosCaracteristicas(0, 0)
+        Temporadas.Rows.Add(0, 1, verano)
+        Dim Sucursales = BL.TraerSucursales(0)
+        Sucursales.Rows.Add(0, 1, 1)
+        Assert.True(BL.Nuevo(BE, Parametros, Temporadas, Sucursales, BL.TraerCategoriasLineas(0), BL.TraerDNI(0), BL.TraerConvenios(0), BL.TraerMarcas(0),
+                             BL.TraerProductos(0), BL.TraerProductosListaNegra(0), BL.TraerCombo(0), BL.TraerGrupo(0), BL.TraerCategoriasLineas2(0), BL.TraerProductos2(0), BL.TraerFormaPago(0)))
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla As VentaRapidaRetailEC = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetailEC"))
+                Ctl(pantalla, "busGeneral").Codigo = "1000100001"
+                Ctl(pantalla, "busGeneral").Codigo = "1000100002"
+                Dim lineas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Cast(Of DataRow)().ToList()
+                Assert.Equal(2, lineas.Count)
+                For Each linea In lineas
+                    Assert.Equal(BE.IDMOTOR, CInt(linea("idmotor")))
+                    Assert.Equal(20D, CDec(linea("porc_descuento")))
+                Next
+            End Using
+        Finally
+            BL.Eliminar(BE.IDMOTOR)
         End Try
     End Sub
 

@@ -163,6 +163,15 @@ namespace DevExpress.XtraGrid
                     value = ce.GetValueByState(Equals(value, true) ? CheckState.Checked : CheckState.Unchecked);
                 if (Equals(value, old) || (value is string t && t == ColumnView.FormatValue(columns[e.ColumnIndex], old))) return;
                 Edit(e.RowIndex, columns[e.ColumnIndex], value, true);
+                // The tick is made in the column's check editor: its EditValueChanged and CheckedChanged are raised, with the editor as sender.
+                if (Table.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn && columns[e.ColumnIndex].ColumnEdit is RepositoryItemCheckEdit check)
+                    using (var ed = check.CreateBoundEditor())
+                    {
+                        ((System.ComponentModel.ISupportInitialize)ed).BeginInit();
+                        ed.EditValue = old;
+                        ((System.ComponentModel.ISupportInitialize)ed).EndInit();
+                        ed.EditValue = value;
+                    }
             };
             Table.CellBeginEdit += (s, e) =>
             {
