@@ -6,7 +6,7 @@ Public Class Con_Logistica_BL
     ''' quantity requested and the quantity in pending orders; products without stock only when Flag_Stock_Cero is S.</summary>
     Public Shared Function Listar_Almacen_Saldo(ByVal Filtro As Object, ByVal TipoBusqueda As Object, ByVal IdAlmacen As Object, ByVal Codigo_Categoria As Object, ByVal Codigo_Linea As Object,
                                                 ByVal Codigo_Marca As Object, ByVal Flag_Stock_Cero As Object) As DataTable
-        Codigo_Linea = Lista(Codigo_Linea) : Codigo_Marca = Lista(Codigo_Marca)
+        Codigo_Linea = ConsultasStock_BL.Texto(Codigo_Linea) : Codigo_Marca = ConsultasStock_BL.Texto(Codigo_Marca)
         Dim sql = "SELECT * FROM (SELECT pr.codigo_producto, pr.producto, pr.categoria, pr.linea, pr.sublinea, pr.marca, pr.codigo_unimed AS unidad_medida, pr.codigo_unimed, CAST(0 AS boolean) AS ok, " &
             "@a AS idalmacen, (SELECT " & Compra_Orden_BL.Stock & " WHERE d.codigo_producto = pr.codigo_producto AND k.codigo_estado <> '05' AND (@a = 0 OR k.idalmacen = @a)) AS saldo, " &
             "(SELECT SUM(d.cantidad_solicitada - d.cantidad_atendida) FROM compras_solicitud_detalle d JOIN compras_solicitud_cabecera s ON s.idsolicitud = d.idsolicitud " &
@@ -19,11 +19,6 @@ Public Class Con_Logistica_BL
         If Dado(Codigo_Marca) Then sql &= " AND CAST(pr.codigo_marca AS varchar(20)) = ANY(string_to_array(@mar, ','))"
         sql &= ") x" & If(CStr(If(Flag_Stock_Cero, "N")) = "S", "", " WHERE COALESCE(x.saldo, 0) <> 0") & " ORDER BY x.producto"
         Return Datos.Tabla(sql, "@a", FilasCompras.Id(IdAlmacen), "@f", "%" & CStr(If(Filtro, "")) & "%", "@cat", Codigo_Categoria, "@lin", Codigo_Linea, "@mar", Codigo_Marca)
-    End Function
-
-    ''' <summary>A list of codes as one text, the codes joined by commas (blanks left out); any other value as it is.</summary>
-    Private Shared Function Lista(ByVal v As Object) As Object
-        Return If(TypeOf v Is String(), String.Join(",", CType(v, String()).Where(Function(x) x <> "")), v)
     End Function
 
     Private Shared Function Dado(ByVal v As Object) As Boolean

@@ -12,7 +12,7 @@ Public Class ConsultasStock_BL
     Private Const Desde0 As Date = #1/1/1900#
 
     ''' <summary>The value as text; a list (the ticked codes of a checked combo) as its codes joined by commas, blanks left out.</summary>
-    Private Shared Function Texto(v As Object) As String
+    Friend Shared Function Texto(v As Object) As String
         If v Is Nothing OrElse IsDBNull(v) Then Return ""
         If TypeOf v Is String() Then Return String.Join(",", CType(v, String()).Select(Function(x) Texto(x)).Where(Function(x) x <> ""))
         Return v.ToString().Trim()

@@ -12,6 +12,10 @@ Public Class Planeamiento_BL
         "LEFT JOIN persona pr ON pr.idpersona = a.idproveedor LEFT JOIN caracteristica_item tp ON tp.iditem = a.idtipotrabajo LEFT JOIN caracteristica_item co ON co.iditem = a.idcolor " &
         "LEFT JOIN almacen al ON al.idalmacen = a.idalmacen WHERE a.codigo_estado <> '05'"
 
+    ''' <summary>A line's adjusted unit cost, local and FOB (foreign): the negotiated one where there is one, else the planned one.</summary>
+    Private Const LocalAjustado As String = "COALESCE(NULLIF(a.costo_unit_local_neg, 0), a.costo_unit_local_plan)"
+    Private Const FobAjustado As String = "COALESCE(NULLIF(a.costo_fob_me_neg, 0), a.costo_fob_me_plan)"
+
     ''' <summary>The month a line's goods reach the stores (idmes_activacion), named as Planeamiento_BA's month editor names it.</summary>
     Private Const Meses As String = " LEFT JOIN (VALUES (1, 'ENERO'), (2, 'FEBRERO'), (3, 'MARZO'), (4, 'ABRIL'), (5, 'MAYO'), (6, 'JUNIO'), (7, 'JULIO'), (8, 'AGOSTO'), " &
         "(9, 'SETIEMBRE'), (10, 'OCTUBRE'), (11, 'NOVIEMBRE'), (12, 'DICIEMBRE')) ms (idmes, mes_activacion) ON ms.idmes = a.idmes_activacion"
@@ -54,7 +58,7 @@ Public Class Planeamiento_BL
             "CASE WHEN f.fase = 4 THEN 'FASE FINAL' ELSE 'FASE ' || CAST(f.fase AS varchar(2)) END AS descripcion_ba, p.titulo AS coleccion, COUNT(a.idplan_ba) AS nro_modelos, " &
             "COUNT(DISTINCT a.codigo_padre) AS nro_padres, COUNT(DISTINCT a.codigo_padre) AS nrocodigo_padre, COALESCE(SUM(a.unidades), 0) AS unidades, " &
             "COALESCE(SUM(a.unidades), 0) AS cantsolicitada, COALESCE(SUM(a.costo_unit_local_plan * a.unidades), 0) AS costoplanificado, " &
-            "COALESCE(SUM(COALESCE(NULLIF(a.costo_unit_local_neg, 0), a.costo_unit_local_plan) * a.unidades), 0) AS costoajustado, " &
+            "COALESCE(SUM(" & LocalAjustado & " * a.unidades), 0) AS costoajustado, " &
             "COALESCE(SUM(a.costo_unit_local_neg * a.unidades), 0) AS costonegociado, COALESCE(SUM(a.costo_real), 0) AS costoreal, COALESCE(SUM(a.recibido), 0) AS unidadereales, " &
             "COALESCE(SUM(a.recibido), 0) AS cantatendida, COALESCE(SUM(a.vta_retail), 0) AS vta_retail, COALESCE(MAX(a.idorden), 0) AS idorden, " &
             "COALESCE(MAX(pf.codigo_estado), '01') AS codigo_estado, MAX(e.estado) AS estado, 0 AS idauditoria " &
@@ -81,7 +85,7 @@ Public Class Planeamiento_BL
             "COALESCE((SELECT SUM(d.cantidad) FROM compras_orden_detalle d JOIN compras_orden_cabecera o ON o.idorden = d.idorden JOIN producto p ON p.codigo_producto = d.codigo_producto " &
             "WHERE p.codigo_padre = a.codigo_padre AND o.codigo_estado <> '05'), 0) AS cant_orden, COALESCE((SELECT SUM(d.cantidad) FROM detalle_kardex d JOIN kardex k " &
             "ON k.idkardex = d.idkardex JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE p.codigo_padre = a.codigo_padre AND k.tipo_movimiento = 'E' AND k.codigo_estado <> '05'), 0) " &
-            "AS cant_atendida, a.costo_unit_local_plan * a.unds_totales AS costospresupuesto, COALESCE(NULLIF(a.costo_unit_local_neg, 0), a.costo_unit_local_plan) * a.unds_totales AS ajustado " &
+            "AS cant_atendida, a.costo_unit_local_plan * a.unds_totales AS costospresupuesto, " & LocalAjustado & " * a.unds_totales AS ajustado " &
             "FROM plan_ba a JOIN plan pl ON pl.idplan = a.idplan LEFT JOIN canal c ON c.idcanal = a.idcanal LEFT JOIN caracteristica_item co ON co.iditem = a.idcolor " &
             "WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " ORDER BY a.idplan_ba")
     End Function
@@ -89,15 +93,15 @@ Public Class Planeamiento_BL
     ''' <summary>Dashboard BA's budget: the plan's units and adjusted costs (negotiated where there is one, else planned) by origin and month.</summary>
     Public Function TraerpresupuestoBA(ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT a.idplan, pl.titulo, a.origen, a.idmes_activacion AS idmes, ms.mes_activacion, SUM(a.unds_totales) AS unid_plan, " &
-            "SUM(COALESCE(NULLIF(a.costo_fob_me_neg, 0), a.costo_fob_me_plan) * a.unds_totales) AS costo_fob_me_ajus, " &
-            "SUM(COALESCE(NULLIF(a.costo_unit_local_neg, 0), a.costo_unit_local_plan) * a.unds_totales) AS costo_unit_local_ajus FROM plan_ba a JOIN plan pl ON pl.idplan = a.idplan" & Meses &
+            "SUM(" & FobAjustado & " * a.unds_totales) AS costo_fob_me_ajus, " &
+            "SUM(" & LocalAjustado & " * a.unds_totales) AS costo_unit_local_ajus FROM plan_ba a JOIN plan pl ON pl.idplan = a.idplan" & Meses &
             " WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " GROUP BY a.idplan, pl.titulo, a.origen, a.idmes_activacion, ms.mes_activacion ORDER BY a.idplan, a.idmes_activacion, a.origen")
     End Function
 
     ''' <summary>Dashboard BA's chart: the adjusted purchase costs and the store sales (vta_retail) by month.</summary>
     Public Function TraerResumenBA(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.idmes_activacion AS idmes, ms.mes_activacion, SUM(COALESCE(NULLIF(a.costo_fob_me_neg, 0), a.costo_fob_me_plan) * a.unds_totales) AS costo_fob_me_ajus, " &
-            "SUM(COALESCE(NULLIF(a.costo_unit_local_neg, 0), a.costo_unit_local_plan) * a.unds_totales) AS costo_unit_local_ajus, SUM(a.vta_retail) AS venta_tda FROM plan_ba a" & Meses &
+        Return Datos.Tabla("SELECT a.idmes_activacion AS idmes, ms.mes_activacion, SUM(" & FobAjustado & " * a.unds_totales) AS costo_fob_me_ajus, " &
+            "SUM(" & LocalAjustado & " * a.unds_totales) AS costo_unit_local_ajus, SUM(a.vta_retail) AS venta_tda FROM plan_ba a" & Meses &
             " WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " GROUP BY a.idmes_activacion, ms.mes_activacion ORDER BY a.idmes_activacion")
     End Function
 
