@@ -1043,29 +1043,35 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Reg. Doc. Ventas: a note (documento) for TORTEVEX against its invoice, of the motive given, also its SUNAT reason when Grabar asks
+    ''' for one; antes readies the screen once the invoice is referred to (its lines copied); saved, its id.</summary>
+    Private Shared Function NotaEnRegDocVentas(documento As String, motivo As String, factura As Integer, antes As Action(Of Tran_Documento_Venta_Edit)) As Integer
+        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each m In Application.OpenForms.OfType(Of Motivo_Anulacion).ToList()
+                                       Ctl(m, "cbMotivoAnulacion").EditValue = motivo
+                                       m.Grabar()
+                                   Next
+                               End Sub
+            F.Show()
+            Ctl(F, "busDocumento").Codigo = documento
+            Ctl(F, "busCliente").Codigo = "774"
+            Ctl(F, "cboMotivo").EditValue = motivo
+            Ctl(F, "busDocRef").Codigo = CStr(factura)
+            antes(F)
+            t.Start()
+            Confirmando(Sub() F.Grabar())
+            Return CInt(Split(CStr(F.Tag), "-")(1))
+        End Using
+    End Function
+
     ''' <summary>Reg. Doc. Ventas: a debit note (004) for TORTEVEX against one of its invoices (118.00): Doc. Ref. lists the invoice, the lines come
     ''' from it, the amount is edited (50.00) and the motive takes no goods; it saves (its SUNAT reason answered) and raises the customer's
     ''' balance by its total.</summary>
     <Fact>
     Public Sub NotaDeDebitoSumaAlSaldoDelCliente()
-        Dim factura = VentaAlCredito(118D, persona:=774), id As Integer
-        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   For Each m In Application.OpenForms.OfType(Of Motivo_Anulacion).ToList()
-                                       Ctl(m, "cbMotivoAnulacion").EditValue = "02"
-                                       m.Grabar()
-                                   Next
-                               End Sub
-            F.Show()
-            Ctl(F, "busDocumento").Codigo = "004"
-            Ctl(F, "busCliente").Codigo = "774"
-            Ctl(F, "cboMotivo").EditValue = "02"
-            Ctl(F, "busDocRef").Codigo = CStr(factura.IdTransaccion)
-            DirectCast(Ctl(F, "gcDetalle").DataSource, DataTable).Rows(0)("precio_unitario") = 50D
-            t.Start()
-            Confirmando(Sub() F.Grabar())
-            id = CInt(Split(CStr(F.Tag), "-")(1))
-        End Using
+        Dim factura = VentaAlCredito(118D, persona:=774)
+        Dim id = NotaEnRegDocVentas("004", "02", factura.IdTransaccion, Sub(F) DirectCast(Ctl(F, "gcDetalle").DataSource, DataTable).Rows(0)("precio_unitario") = 50D)
         Dim filas = Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idpersona = 774 AND a.idtransaccion IN (" & factura.IdTransaccion & ", " & id & ")")
         Assert.Equal(118D + 50D, filas.Rows.Cast(Of DataRow)().Sum(Function(r) CDec(r("saldo"))))
     End Sub
@@ -1074,24 +1080,8 @@ Public Class PantallasFinanzasTests
     ''' reason, its type and the invoice's SUNAT code; TipoNotaCredito (83) lists the note with its Tipo.</summary>
     <Fact>
     Public Sub NotaDeCreditoGuardaSuTipoYMotivoSunat()
-        Dim factura = VentaAlCredito(118D, persona:=774), id As Integer
-        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   For Each m In Application.OpenForms.OfType(Of Motivo_Anulacion).ToList()
-                                       Ctl(m, "cbMotivoAnulacion").EditValue = "07"
-                                       m.Grabar()
-                                   Next
-                               End Sub
-            F.Show()
-            Ctl(F, "busDocumento").Codigo = "003"
-            Ctl(F, "busCliente").Codigo = "774"
-            Ctl(F, "cboMotivo").EditValue = "07"
-            Ctl(F, "busAlmacen").EditValue = 1
-            Ctl(F, "busDocRef").Codigo = CStr(factura.IdTransaccion)
-            t.Start()
-            Confirmando(Sub() F.Grabar())
-            id = CInt(Split(CStr(F.Tag), "-")(1))
-        End Using
+        Dim factura = VentaAlCredito(118D, persona:=774)
+        Dim id = NotaEnRegDocVentas("003", "07", factura.IdTransaccion, Sub(F) Ctl(F, "busAlmacen").EditValue = 1)
         Assert.Equal(7, CInt(Documento_Transaccion_BL.traerTiposNC(Nothing, Nothing, "a.idtransaccion=" & id).Rows(0)("tipo_notacredito")))
         Assert.Equal("01", CStr(Ejecutar("SELECT codigo_documento_ref FROM cabecera_documento WHERE idtransaccion = @id AND motivo_sunat <> ''", "@id", id)))
     End Sub
