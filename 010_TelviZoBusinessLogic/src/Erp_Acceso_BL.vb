@@ -24,12 +24,12 @@ Public Class Erp_Acceso_BL
         Return BE
     End Function
 
-    ''' <summary>Every program of the module (all when IdModulo is 0) with the access types of the screens' toolbars (Exportar .. Anular); ok marks those the grant holds.</summary>
+    ''' <summary>Every program of the module (all when IdModulo is 0) with the access types it offers (erp_programa_detalle: those its screens check); ok marks those the grant holds.</summary>
     Public Shared Function Listar_Programas(ByVal IdAcceso As Integer, ByVal IdModulo As Integer) As DataTable
-        Dim tipos = String.Join(" UNION ALL ", Array.ConvertAll(Array.FindAll(CType([Enum].GetValues(GetType(Definiciones.eTipoAcceso)), Definiciones.eTipoAcceso()), Function(t) t <= Definiciones.eTipoAcceso.Anular),
+        Dim tipos = String.Join(" UNION ALL ", Array.ConvertAll(CType([Enum].GetValues(GetType(Definiciones.eTipoAcceso)), Definiciones.eTipoAcceso()),
                                 Function(t) "SELECT " & CInt(t) & " AS tipo_acceso, '" & t.ToString() & "' AS acceso"))
         Return Datos.Booleano(Datos.Tabla("SELECT CASE WHEN d.codigo IS NULL THEN 0 ELSE 1 END AS ok, p.codigo, p.programa, t.tipo_acceso, t.acceso, COALESCE(p.idmodulo, 0) AS idmodulo " &
-            "FROM erp_programa p CROSS JOIN (" & tipos & ") t LEFT JOIN erp_acceso_detalle d ON d.idacceso = @id AND d.codigo = p.codigo AND d.tipo_acceso = t.tipo_acceso " &
+            "FROM erp_programa p INNER JOIN erp_programa_detalle pd ON pd.codigo = p.codigo INNER JOIN (" & tipos & ") t ON t.tipo_acceso = pd.idacceso LEFT JOIN erp_acceso_detalle d ON d.idacceso = @id AND d.codigo = p.codigo AND d.tipo_acceso = t.tipo_acceso " &
             "WHERE (@m = 0 OR p.idmodulo = @m) ORDER BY p.programa, t.tipo_acceso", "@id", IdAcceso, "@m", IdModulo), "ok")
     End Function
 

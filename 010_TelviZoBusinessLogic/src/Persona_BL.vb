@@ -324,35 +324,68 @@ Public Class Persona_BL
         Return Datos.Tabla(ListaAsistencia & Datos.Filtro(Filtro) & " ORDER BY a.fecha, a.hora")
     End Function
 
+    ''' <summary>SQL: the whole minutes from the time B to the time A (texts or timestamps), negative when A is earlier.</summary>
+    Private Shared Function Minutos(ByVal A As String, ByVal B As String) As String
+        Return "CAST(FLOOR(EXTRACT(EPOCH FROM CAST(" & A & " AS time) - CAST(" & B & " AS time)) / 60) AS int)"
+    End Function
+
+    ''' <summary>SQL: the minutes M as HH:MM.</summary>
+    Private Shared Function HorasMinutos(ByVal M As String) As String
+        Return "LPAD(CAST(" & M & " / 60 AS varchar(10)), 2, '0') || ':' || LPAD(CAST(" & M & " % 60 AS varchar(10)), 2, '0')"
+    End Function
+
+    ''' <summary>SQL over x.fecha and the worker's schedule hr (HorarioDeX): its column of that weekday, ing the entry, sal the exit.</summary>
+    Private Shared Function DelDia(ByVal Columna As String) As String
+        Return "CASE EXTRACT(ISODOW FROM x.fecha) WHEN 1 THEN hr.lun" & Columna & " WHEN 2 THEN hr.mar" & Columna & " WHEN 3 THEN hr.mie" & Columna & " WHEN 4 THEN hr.jue" & Columna &
+            " WHEN 5 THEN hr.vie" & Columna & " WHEN 6 THEN hr.sab" & Columna & " ELSE hr.dom" & Columna & " END"
+    End Function
+
+    Private Const DiaSemana As String = "CASE EXTRACT(ISODOW FROM x.fecha) WHEN 1 THEN 'LUNES' WHEN 2 THEN 'MARTES' WHEN 3 THEN 'MIERCOLES' WHEN 4 THEN 'JUEVES' WHEN 5 THEN 'VIERNES' " &
+        "WHEN 6 THEN 'SABADO' ELSE 'DOMINGO' END AS dia_semana"
+
+    ''' <summary>The worker's (x.idpersona) last record t with its area ar, and the schedule hr assigned to the worker.</summary>
+    Private Const HorarioDeX As String = "LEFT JOIN trabajador t ON t.idpersona = x.idpersona AND t.secuencia = (SELECT MAX(t2.secuencia) FROM trabajador t2 WHERE t2.idpersona = x.idpersona) " &
+        "LEFT JOIN area ar ON ar.idarea = t.idarea LEFT JOIN horario hr ON hr.codigo_horario = (SELECT MIN(ph.codigo_horario) FROM personas_horarios ph WHERE ph.idpersona = x.idpersona) "
+
     ''' <summary>Per worker and day: first entry (ingreso), last exit (salida) and the time between (horas_trabajadas HH:MM, as whole
     ''' hours horas_trabajadas1 and minutos_trabajados, total_horas in hours), the minutes late against the entry of the worker's
     ''' schedule (horario) that weekday (tardanzas), day name and week, and the worker's area, cargo, gerencia, empresa and
     ''' fecha_ingreso; Filtro is given SQL over a.</summary>
     Public Shared Function listaRegAsistenciaDia(ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT x.*, s.sucursal, x.minutos / 60 AS horas_trabajadas1, x.minutos % 60 AS minutos_trabajados, " &
-            "LPAD(CAST(x.minutos / 60 AS varchar(10)), 2, '0') || ':' || LPAD(CAST(x.minutos % 60 AS varchar(10)), 2, '0') AS horas_trabajadas, ROUND(x.minutos / 60.0, 2) AS total_horas, " &
-            "CASE EXTRACT(ISODOW FROM x.fecha) WHEN 1 THEN 'LUNES' WHEN 2 THEN 'MARTES' WHEN 3 THEN 'MIERCOLES' WHEN 4 THEN 'JUEVES' WHEN 5 THEN 'VIERNES' WHEN 6 THEN 'SABADO' " &
-            "ELSE 'DOMINGO' END AS dia_semana, CAST(EXTRACT(WEEK FROM x.fecha) AS int) AS semana, hr.horario, COALESCE(GREATEST(0, CAST(FLOOR(EXTRACT(EPOCH FROM CAST(x.ingreso AS time) - " &
-            "CAST(CASE EXTRACT(ISODOW FROM x.fecha) WHEN 1 THEN hr.luning WHEN 2 THEN hr.maring WHEN 3 THEN hr.mieing WHEN 4 THEN hr.jueing WHEN 5 THEN hr.vieing WHEN 6 THEN hr.sabing " &
-            "ELSE hr.doming END AS time)) / 60) AS int)), 0) AS tardanzas, ar.area, ca.cargo, t.gerencia, e.empresa, t.fecha_ingreso " &
+            HorasMinutos("x.minutos") & " AS horas_trabajadas, ROUND(x.minutos / 60.0, 2) AS total_horas, " &
+            DiaSemana & ", CAST(EXTRACT(WEEK FROM x.fecha) AS int) AS semana, hr.horario, COALESCE(GREATEST(0, " & Minutos("x.ingreso", DelDia("ing")) & "), 0) AS tardanzas, " &
+            "ar.area, ca.cargo, t.gerencia, e.empresa, t.fecha_ingreso " &
             "FROM (SELECT a.idpersona, p.persona, p.numero_identidad, a.fecha, MIN(CASE WHEN a.entrada_salida = 'E' THEN a.hora END) AS ingreso, " &
-            "MAX(CASE WHEN a.entrada_salida = 'S' THEN a.hora END) AS salida, a.idsucursal, COALESCE(GREATEST(0, CAST(FLOOR(EXTRACT(EPOCH FROM " &
-            "CAST(MAX(CASE WHEN a.entrada_salida = 'S' THEN a.hora END) AS time) - CAST(MIN(CASE WHEN a.entrada_salida = 'E' THEN a.hora END) AS time)) / 60) AS int)), 0) AS minutos " &
+            "MAX(CASE WHEN a.entrada_salida = 'S' THEN a.hora END) AS salida, a.idsucursal, COALESCE(GREATEST(0, " &
+            Minutos("MAX(CASE WHEN a.entrada_salida = 'S' THEN a.hora END)", "MIN(CASE WHEN a.entrada_salida = 'E' THEN a.hora END)") & "), 0) AS minutos " &
             "FROM reg_asistencia a LEFT JOIN persona p ON p.idpersona = a.idpersona " &
             "WHERE a.codigo_estado = '01'" & Datos.Filtro(Filtro) & " GROUP BY a.idpersona, p.persona, p.numero_identidad, a.fecha, a.idsucursal) x " &
-            "LEFT JOIN m_sucursales s ON s.idsucursal = x.idsucursal LEFT JOIN trabajador t ON t.idpersona = x.idpersona AND t.secuencia = " &
-            "(SELECT MAX(t2.secuencia) FROM trabajador t2 WHERE t2.idpersona = x.idpersona) LEFT JOIN area ar ON ar.idarea = t.idarea LEFT JOIN cargo ca ON ca.idcargo = t.idcargo " &
-            "LEFT JOIN empresa e ON e.idempresa = t.idempresa LEFT JOIN horario hr ON hr.codigo_horario = (SELECT MIN(ph.codigo_horario) FROM personas_horarios ph WHERE ph.idpersona = x.idpersona) " &
-            "ORDER BY x.fecha, x.persona")
+            "LEFT JOIN m_sucursales s ON s.idsucursal = x.idsucursal " & HorarioDeX & "LEFT JOIN cargo ca ON ca.idcargo = t.idcargo " &
+            "LEFT JOIN empresa e ON e.idempresa = t.idempresa ORDER BY x.fecha, x.persona")
     End Function
 
-    ''' <summary>Attendance of the head office per worker and day (num_doc, apellidos, nombres, fecha, entro, salio);
-    ''' Filtro is given SQL over DC (reg_asistencia).</summary>
+    ''' <summary>Attendance of the head office per worker and day: num_doc, apellidos, nombres, fecha, first entry (entro) and last
+    ''' exit (salio), and against the worker's schedule that weekday (found as listaRegAsistenciaDia finds it): the day's name, the
+    ''' group (the worker's area), the shift (turno) with its entry and exit (horario_ingreso, horario_salida), the late entry
+    ''' (tardanzas), early exit (adelanto), time after the exit (horas_extras), the shift's time missed (horas_no_trabajadas: late
+    ''' plus early) and the time from entry to exit (horas_trabajadas), each as HH:MM and in hours (*_decimal); Filtro is given SQL
+    ''' over DC (reg_asistencia).</summary>
     Public Shared Function listaRegAsistenciaSedeCentral(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT p.numero_identidad AS num_doc, COALESCE(p.apellido_paterno, '') || ' ' || COALESCE(p.apellido_materno, '') AS apellidos, p.nombres, DC.fecha, " &
+        Dim tarde = "COALESCE(GREATEST(0, " & Minutos("x.entro", DelDia("ing")) & "), 0)", antes = "COALESCE(GREATEST(0, " & Minutos(DelDia("sal"), "x.salio") & "), 0)"
+        Dim columnas As New List(Of String)
+        For Each c In {"tardanzas", "adelanto", "horas_extras", "horas_no_trabajadas", "horas_trabajadas"}
+            columnas.Add(HorasMinutos("y.m_" & c) & " AS " & c & ", ROUND(y.m_" & c & " / 60.0, 2) AS " & c & "_decimal")
+        Next
+        Return Datos.Tabla("SELECT y.num_doc, y.apellidos, y.nombres, y.fecha, y.entro, y.salio, y.dia_semana, y.grupo, y.turno, y.horario_ingreso, y.horario_salida, " &
+            String.Join(", ", columnas) & " FROM (SELECT x.*, " & DiaSemana & ", ar.area AS grupo, hr.horario AS turno, " &
+            "CAST(CAST(" & DelDia("ing") & " AS time) AS varchar(8)) AS horario_ingreso, CAST(CAST(" & DelDia("sal") & " AS time) AS varchar(8)) AS horario_salida, " &
+            tarde & " AS m_tardanzas, " & antes & " AS m_adelanto, COALESCE(GREATEST(0, " & Minutos("x.salio", DelDia("sal")) & "), 0) AS m_horas_extras, " &
+            tarde & " + " & antes & " AS m_horas_no_trabajadas, COALESCE(GREATEST(0, " & Minutos("x.salio", "x.entro") & "), 0) AS m_horas_trabajadas " &
+            "FROM (SELECT DC.idpersona, p.numero_identidad AS num_doc, COALESCE(p.apellido_paterno, '') || ' ' || COALESCE(p.apellido_materno, '') AS apellidos, p.nombres, DC.fecha, " &
             "MIN(CASE WHEN DC.entrada_salida = 'E' THEN DC.hora END) AS entro, MAX(CASE WHEN DC.entrada_salida = 'S' THEN DC.hora END) AS salio " &
             "FROM reg_asistencia DC INNER JOIN persona p ON p.idpersona = DC.idpersona WHERE DC.codigo_estado = '01'" & Datos.Filtro(Filtro) &
-            " GROUP BY p.numero_identidad, p.apellido_paterno, p.apellido_materno, p.nombres, DC.fecha ORDER BY DC.fecha, apellidos")
+            " GROUP BY DC.idpersona, p.numero_identidad, p.apellido_paterno, p.apellido_materno, p.nombres, DC.fecha) x " & HorarioDeX & ") y ORDER BY y.fecha, y.apellidos")
     End Function
 
     Public Shared Function NuevoRegAsistencia(ByVal BE As IngresoSalidaTrabajador_BE) As Boolean

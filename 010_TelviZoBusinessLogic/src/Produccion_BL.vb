@@ -6,7 +6,7 @@ Public Class Produccion_BL
     Private Const Lista As String = "SELECT o.idot, o.idot AS ""IDOT"", o.codigo_produccion AS ""CODIGO_PRODUCCION"", o.fecha_inicio AS ""FECHA_INICIO"", o.codigo_estado AS ""CODIGO_ESTADO"", " &
         "e.estado AS ""ESTADO"", f.fase AS ""FASE"", r.responsable AS ""RESPONSABLE"", o.usuario_creacion AS ""USUARIO_CREACION"", o.fecha_inicio_fase, " &
         "CAST(CURRENT_DATE - CAST(o.fecha_inicio_fase AS date) AS int) AS ""DIAS_FASE"", m.marca, p.persona AS taller, CAST(NULL AS varchar(150)) AS auditor, " &
-        "CAST(o.codigo_produccion AS varchar(20)) AS codigo FROM orden_produccion o LEFT JOIN fase f ON f.idfase = o.idfase " &
+        "CAST(o.codigo_produccion AS varchar(20)) AS codigo, o.idfase, o.idauditoria FROM orden_produccion o LEFT JOIN fase f ON f.idfase = o.idfase " &
         "LEFT JOIN fase_responsable r ON r.idresponsable = o.idresponsable LEFT JOIN marca m ON m.codigo_marca = o.codigo_marca LEFT JOIN persona p ON p.idpersona = o.idpersona " &
         "LEFT JOIN estado e ON e.codigo_estado = o.codigo_estado WHERE CAST(o.fecha_inicio AS date) BETWEEN CAST(@fi AS date) AND CAST(@ff AS date)"
 

@@ -140,6 +140,34 @@ Public Class PantallasGTests
         End Try
     End Sub
 
+    ''' <summary>Issue 204: a right ticked in Accesos is the one the program's screen checks: Documentos' Registrar, granted to group
+    ''' VENTAS, shows Man_Documento's Nuevo to the user VENTAS; its Auditar, not granted, stays hidden.</summary>
+    <Fact>
+    Public Sub Man_Erp_Acceso_EditConcedeElAccesoQueLaPantallaConsulta()
+        Dim antes = CInt(Ejecutar("SELECT COALESCE(MAX(idacceso), 0) FROM erp_acceso"))
+        Dim usuario = ConfigurationManager.AppSettings("usuario_id")
+        Try
+            Using pantalla As New Man_Erp_Acceso_Edit With {.Id_Registro = 0}
+                pantalla.Show()
+                Ctl(pantalla, "cbGrupo").EditValue = 2
+                DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo = " & CInt(General.ePrograma.Documentos) & " AND acceso = 'Registrar'").Single()("ok") = True
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            ConfigurationManager.AppSettings.Set("usuario_id", "VENTAS")
+            General.TB_Acceso = Nothing
+            Using lista As New Man_Documento
+                lista.Show()
+                Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, Ctl(lista, "btnNuevo").Visibility)
+                Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, Ctl(lista, "btnAuditoria").Visibility)
+            End Using
+        Finally
+            ConfigurationManager.AppSettings.Set("usuario_id", usuario)
+            General.TB_Acceso = Nothing
+            Ejecutar("DELETE FROM erp_acceso_detalle WHERE idacceso > @a", "@a", antes)
+            Ejecutar("DELETE FROM erp_acceso WHERE idacceso > @a", "@a", antes)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Transferencias_ParametroGrabaLaListaBlancaConSuSemana()
         Dim fecha = New Date(Now.Year, 1, 9)
