@@ -520,13 +520,15 @@ Partial Public Class ContabilizarVentas
 
                     ' A zero idvoucher_cobranza means no collection voucher exists yet. After a
                     ' successful insert its sequence, id and date are stored on the transaction.
+                    ' A voucher that is not its register's payments' is of a collection posted alone
+                    ' (Contabilizar Ventas Credito) and stays as it is.
                     If row("idvoucher_cobranza") = 0 Then
                         Dim resultId As Integer = 0
                         resultId = Voucher_BL.Nuevo(voucherCob)
                         If resultId > 0 Then
                             Documento_Transaccion_BL.actualizaVoucherCobranza(row("idtransaccion"), voucherCob.Secuencia, resultId, voucherCob.Fecha)
                         End If
-                    Else
+                    ElseIf row("idvoucher_cobranza") = row("idvoucher_cobranza_caja") Then
                         Voucher_BL.Actualiza(voucherCob)
                     End If
                 Else

@@ -61,6 +61,10 @@ Public Class Cuenta_Banco_BL
             l.Ejecutar("INSERT INTO cuenta_banco (codigo_banco, cuenta_banco, " & Campos & ", serie_documento, idempresa, codigo_estado, idauditoria) VALUES (@Codigo_Banco, @Cuenta_Banco, @" &
                        Campos.Replace(", ", ", @") & ", " & SerieDocumento & ", @e, COALESCE(@Codigo_Estado, '01'), @IdAuditoria)", Datos.DeBE(BE, "@e", Datos.IdEmpresa()))
             GrabarDetalles(l, BE)
+            ' A cash box comes with no ledger accounts (CajasEdit gives none): it takes those of its bank's (CAJA, 000) first box, as the seeded box has them.
+            If BE.Detalles Is Nothing Then l.Ejecutar("INSERT INTO cuenta_banco_detalle (codigo_banco, cuenta_banco, idplancontable, cuenta, cuenta_me, codigo_estado, idauditoria) " &
+                "SELECT codigo_banco, @c, idplancontable, cuenta, cuenta_me, codigo_estado, @aud FROM cuenta_banco_detalle WHERE codigo_banco = @b AND cuenta_banco = " &
+                "(SELECT MIN(cuenta_banco) FROM cuenta_banco_detalle WHERE codigo_banco = @b)", "@b", BE.Codigo_Banco, "@c", BE.Cuenta_Banco, "@aud", BE.IdAuditoria)
             l.Confirmar()
         End Using
         Return True

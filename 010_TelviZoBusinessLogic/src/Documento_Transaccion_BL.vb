@@ -72,7 +72,7 @@ Public Class Documento_Transaccion_BL
     ''' b (persona), c (documento), f (forma_pago), j (orden_distribucion). The flags of the longer form keep only the documents
     ''' with a balance (Con_Saldo), without one (Cancelados) or all. With what posting the sales reads: flag_pos, flag_notacredito,
     ''' porc_impuesto, the branch's centro_costo, idvoucher_cobranza (of its collections, else of its register's payments) and its number
-    ''' (cobranza), flag_periodo_cerrado (the sales book's period of the document is
+    ''' (cobranza), idvoucher_cobranza_caja (of its register's payments: the one Contabilizar Ventas posts for the whole document), flag_periodo_cerrado (the sales book's period of the document is
     ''' closed; no points are paid on these documents); ok is the unticked Boolean mark of the lists that pick documents. Pos lists the
     ''' POS sales too, as Reg. Doc. Ventas and Contabilizar Ventas do (they open and post them); the receivables leave it unset. The receivables and Firmado (Reg. Doc. Ventas'
     ''' list) give a wholesale credit note's amounts negative, a credit against the customer; posting reads them positive, a POS note's too.</summary>
@@ -84,6 +84,7 @@ Public Class Documento_Transaccion_BL
         Return Datos.Booleano(Datos.Tabla("SELECT a.*, (SELECT " & Voucher_BL.Comprobante & " FROM voucher v WHERE v.idvoucher = a.idvoucher_cobranza) AS cobranza FROM (SELECT a.*, x.flag_pos, x.flag_notacredito, x.porcentaje_impuesto AS porc_impuesto, x.flag_percepcion, x.importe_percepcion, s.centro_costo, 0 AS puntos_aplicados, " &
                            "COALESCE((SELECT MAX(y.idvoucher_cobranza) FROM movimiento_documento y WHERE y.idtransaccion = a.idtransaccion AND y.codigo_estado <> '05'), " &
                            "(SELECT MAX(z.idvoucher_cobranza) FROM movimiento_caja_venta z WHERE z.idtransaccion = a.idtransaccion), 0) AS idvoucher_cobranza, " &
+                           "COALESCE((SELECT MAX(z.idvoucher_cobranza) FROM movimiento_caja_venta z WHERE z.idtransaccion = a.idtransaccion), 0) AS idvoucher_cobranza_caja, " &
                            "COALESCE((SELECT k.flag_cerrado FROM libro_contable_cierre k JOIN libro_contable_detalle l ON l.codigo_libro = k.codigo_libro " &
                            "AND l.concepto = 'REGISTRO DE VENTAS' WHERE k.anio = EXTRACT(YEAR FROM a.fecha_documento) AND k.mes = EXTRACT(MONTH FROM a.fecha_documento) LIMIT 1), 'N') AS flag_periodo_cerrado FROM (" &
                            If(Firmado, CarteraFirmada, If(Pos, CarteraContable, Cartera)) & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_documento") & Datos.Filtro(Filtro) & ") a" & saldo & ") a " &
@@ -91,14 +92,15 @@ Public Class Documento_Transaccion_BL
                            "@ini", FechaIni, "@fin", FechaFin), "ok")
     End Function
 
-    ''' <summary>Documents sold on credit, with the collections of the period to account for.</summary>
+    ''' <summary>Documents sold on credit, with the collections of the period to account for (not a letters' exchange, idfinanciamiento, which 307 posts).</summary>
     Public Shared Function Listar_Todos_Cabecera_Credito(ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal Filtro As String) As DataTable
-        ' With what its list (ContabilizarVentasCredito) shows: the document, its person, currency and branch's cost centre, and the unticked mark.
-        Dim lista = Movimientos.Replace("SELECT a.idtransaccion,", "SELECT c.abreviado || ' ' || h.documento AS doc, c.abreviado, p.persona, p.numero_identidad, h.fecha_documento, " &
+        ' With what its list (ContabilizarVentasCredito) shows: the document, its person, the collection's currency (mon) and branch's cost centre, and the unticked mark;
+        ' codigo_moneda is the document's, which voucherCobranza's receivable and voucher follow (its cash line the payment's).
+        Dim lista = Movimientos.Replace(" a.codigo_moneda, a.importe,", " h.codigo_moneda, a.importe,").Replace("SELECT a.idtransaccion,", "SELECT c.abreviado || ' ' || h.documento AS doc, c.abreviado, p.persona, p.numero_identidad, h.fecha_documento, " &
             "h.fecha_documento AS fecha_venta, mo.abreviado AS mon, a.importe AS importe_total, a.importe_mn AS importe_total_soles, a.importe_me AS importe_total_dolares, " &
             "s.centro_costo, 'N' AS ok, (SELECT " & Voucher_BL.Comprobante & " FROM voucher v WHERE v.idvoucher = a.idvoucher_cobranza) AS comprobante_cobranza, a.idtransaccion,").Replace(" WHERE a.codigo_estado <> '05'", " LEFT JOIN persona p ON p.idpersona = h.idpersona " &
             "LEFT JOIN moneda mo ON mo.codigo_moneda = a.codigo_moneda LEFT JOIN m_sucursales s ON s.idsucursal = h.idsucursal WHERE a.codigo_estado <> '05'")
-        Return Datos.Booleano(Datos.Tabla(lista & " AND h.codigo_forpag <> '001' AND h.flag_pos = 'N'" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_cobranza") & Datos.Filtro(Filtro) &
+        Return Datos.Booleano(Datos.Tabla(lista & " AND h.codigo_forpag <> '001' AND h.flag_pos = 'N' AND a.idfinanciamiento = 0" & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_cobranza") & Datos.Filtro(Filtro) &
                            " ORDER BY a.fecha_cobranza, a.idtransaccion", "@ini", FechaIni, "@fin", FechaFin), "ok")
     End Function
 
@@ -415,8 +417,9 @@ Public Class Documento_Transaccion_BL
     Public Shared Sub actualizaVoucherCobranza(ByVal IdTransaccion As Object, ByVal Secuencia As Object, ByVal IdVoucher As Object, ByVal Fecha As Object)
         Datos.Ejecutar("UPDATE movimiento_documento SET idvoucher_cobranza = @v, flag_contabilizado = 'S' WHERE idtransaccion = @id AND (movimiento = @s OR @s = 0)",
                        "@v", CInt(Val(If(IdVoucher, 0))), "@id", CInt(Val(If(IdTransaccion, 0))), "@s", CInt(Val(If(Secuencia, 0))))
-        ' A point-of-sale sale has no collections: its register's payments keep the voucher.
-        Datos.Ejecutar("UPDATE movimiento_caja_venta SET idvoucher_cobranza = @v WHERE idtransaccion = @id", "@v", CInt(Val(If(IdVoucher, 0))), "@id", CInt(Val(If(IdTransaccion, 0))))
+        ' A point-of-sale sale has no collections: its register's payments keep the voucher of the whole document (Secuencia 0), not one of a collection posted alone.
+        Datos.Ejecutar("UPDATE movimiento_caja_venta SET idvoucher_cobranza = @v WHERE idtransaccion = @id AND @s = 0", "@v", CInt(Val(If(IdVoucher, 0))), "@id", CInt(Val(If(IdTransaccion, 0))),
+                       "@s", CInt(Val(If(Secuencia, 0))))
     End Sub
 
     Public Shared Sub actualizaVoucherCobranzaCredito(ByVal IdTransaccion As Object, ByVal Movimiento As Object, ByVal IdVoucher As Object, ByVal Fecha_Cobranza As Object)

@@ -248,6 +248,25 @@ Public Class PantallasFinanzasTests
         Assert.Equal("D 75.00, H 75.00", asiento(1))
     End Sub
 
+    ''' <summary>Contabilizar Ventas Crédito (319): a soles invoice's US$ 20.00 collection (S/ 75.00) is posted in soles, the invoice's currency,
+    ''' crediting the invoice's account (1212), which Contabilizar Ventas debits, as its cash goes to the debit.</summary>
+    <Fact>
+    Public Sub CobranzaEnDolaresDeFacturaEnSolesAbonaSuCuenta()
+        Dim doc = VentaAlCredito(184.3D)
+        Documento_Transaccion_BL.registraMovimientos(New List(Of Documento_Transaccion_BE.MovimientoBE) From {New Documento_Transaccion_BE.MovimientoBE With {
+            .idtransaccion = doc.IdTransaccion, .fecha = Today, .codigo_forma_pagoventa = "001", .codigo_moneda = "02", .tipo_cambio = 3.75D, .importe = 20D,
+            .importe_mn = 75D, .importe_me = 20D}})
+        Using F As New ContabilizarVentasCredito
+            F.Show()
+            F.actualizar_inicio() : F.actualizar_fin()
+            DirectCast(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion=" & doc.IdTransaccion)(0)("ok") = True
+            F.voucherInicio()
+        End Using
+        Dim id = Ejecutar("SELECT idvoucher_cobranza FROM movimiento_documento WHERE idtransaccion = @t", "@t", doc.IdTransaccion)
+        Assert.Equal("1011 D 75.00 01, 1212 H 75.00 01", Ejecutar("SELECT string_agg(cuenta || ' ' || dh || ' ' || importe_soles || ' ' || codigo_moneda, ', ' ORDER BY dh) " &
+                                                             "FROM voucher_detalle WHERE idvoucher = @v", "@v", id))
+    End Sub
+
     ''' <summary>Reg. Doc. Ventas (51): Anular of an invoice whose collection is posted (Contabilizar Ventas Crédito, 319) is refused, as before it is posted.</summary>
     <Fact>
     Public Sub AnularVentaConCobranzaContabilizadaSeNiega()
