@@ -44,6 +44,12 @@ INSERT INTO mb_demo.caracteristica (idcaracteristica, caracteristica, identifica
 VALUES (2810, 'HECHO EN', 'HECHO EN', 'N', '01'), (2811, 'TIPO COMPRA', 'TIPO COMPRA', 'N', '01') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.caracteristica_item (iditem, idcaracteristica, item, abreviado, codigo_estado)
 VALUES (896, 2810, 'PERU', 'PE', '01'), (915, 2811, 'LOCAL', 'LOC', '01'), (916, 2811, 'IMPORTADO', 'IMP', '01') ON CONFLICT DO NOTHING;
+-- The product types of ProductoBA's and ProductoTerminadoEdit's Tipo de Producto finder (identificador 'Tipo Producto'), which a plan
+-- line keeps in plan_ba.idtipotrabajo.
+INSERT INTO mb_demo.caracteristica (idcaracteristica, caracteristica, identificador, flag_planificacion, codigo_estado)
+VALUES (2812, 'TIPO PRODUCTO', 'Tipo Producto', 'N', '01') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.caracteristica_item (iditem, idcaracteristica, item, abreviado, codigo_estado)
+VALUES (281201, 2812, 'PRENDA', 'PR', '01'), (281202, 2812, 'ACCESORIO', 'AC', '01'), (281203, 2812, 'CALZADO', 'CA', '01') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.familia_categoria (idcategoria, categoria, abreviado, secuencia_categoria, flag_categoria_comercial, idsegmento_sunat)
 VALUES (3, 'TELAS', '30', 30, 'N', 1), (4, 'HILADO', '40', 40, 'N', 1)
 ON CONFLICT DO NOTHING;

@@ -2,11 +2,11 @@
 ''' their summary, budget and follow-up against the purchase orders.</summary>
 Public Class Planeamiento_BL
 
-    Private Const Lineas As String = "SELECT a.*, a.descripcion AS descripcion_ba, a.fase AS idfase, c.canal, m.marca, p.persona AS ""Cliente"", e.estado, t.temporada, fc.categoria, li.linea, FALSE AS ok, " &
+    Private Const Lineas As String = "SELECT a.*, a.descripcion AS descripcion_ba, a.fase AS idfase, c.canal, m.marca, p.persona AS ""Cliente"", e.estado, t.item AS temporada, fc.categoria, li.linea, FALSE AS ok, " &
         "a.costo_unit_local_plan * a.unidades AS costoplanificado, a.costo_unit_local_neg * a.unidades AS costonegociado, sc.item AS subcategoria, sl.sublinea, mt.item AS material, " &
         "pr.persona AS proveedor, tp.item AS tipo, co.item AS color, al.almacen FROM plan_ba a LEFT JOIN canal c ON c.idcanal = a.idcanal " &
         "LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN persona p ON p.idpersona = a.idcliente LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado " &
-        "LEFT JOIN temporada t ON t.codigotemporada = a.idtemporada LEFT JOIN familia_categoria fc ON fc.idcategoria = a.idcategoria " &
+        "LEFT JOIN caracteristica_item t ON t.iditem = a.idtemporada LEFT JOIN familia_categoria fc ON fc.idcategoria = a.idcategoria " &
         "LEFT JOIN familia_linea li ON li.idcategoria = a.idcategoria AND li.idlinea = a.idlinea LEFT JOIN caracteristica_item sc ON sc.iditem = a.idsubcategoria " &
         "LEFT JOIN familia_sublinea sl ON sl.idcategoria = a.idcategoria AND sl.idlinea = a.idlinea AND sl.idsublinea = a.idsublinea LEFT JOIN caracteristica_item mt ON mt.iditem = a.idmaterial " &
         "LEFT JOIN persona pr ON pr.idpersona = a.idproveedor LEFT JOIN caracteristica_item tp ON tp.iditem = a.idtipotrabajo LEFT JOIN caracteristica_item co ON co.iditem = a.idcolor " &
@@ -73,9 +73,13 @@ Public Class Planeamiento_BL
             "@p", CInt(Val(If(IdPlan, 0))), "@f", CInt(Val(If(IdFase, 0))))
     End Function
 
+    ''' <summary>Dashboard BA's pivot: the parent styles and lines by plan (its title), brand, year and month the phase was last updated
+    ''' (plan_fase.fecha), phase, collection and channel.</summary>
     Public Function TraerNroPadresFase(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.fase, COUNT(DISTINCT a.codigo_padre) AS nro_padres, COUNT(*) AS nro_modelos FROM plan_ba a WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) &
-                           " GROUP BY a.fase ORDER BY a.fase")
+        Return Datos.Tabla("SELECT a.idplan, pl.titulo, m.marca, CAST(EXTRACT(YEAR FROM pf.fecha) AS int) AS anio_actualizacion, CAST(EXTRACT(MONTH FROM pf.fecha) AS int) AS men_actualizacion, " &
+                           "a.fase, a.coleccion, c.canal, COUNT(DISTINCT a.codigo_padre) AS nro_padres, COUNT(*) AS nro_modelos FROM plan_ba a JOIN plan pl ON pl.idplan = a.idplan " &
+                           "LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca LEFT JOIN plan_fase pf ON pf.idplan = a.idplan AND pf.fase = a.fase LEFT JOIN canal c ON c.idcanal = a.idcanal " &
+                           "WHERE a.codigo_estado <> '05'" & Datos.Filtro(Filtro) & " GROUP BY a.idplan, pl.titulo, m.marca, pf.fecha, a.fase, a.coleccion, c.canal ORDER BY a.fase")
     End Function
 
     ''' <summary>Each line of Dashboard BA's follow-up: its plan, channel, phase, collection, style and colour; its units; the units

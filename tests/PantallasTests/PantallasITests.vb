@@ -187,6 +187,34 @@ Public Class PantallasITests
         End Try
     End Sub
 
+    ''' <summary>Issue 202: the season a plan line is given in ProductoBA (a TEMPORADAS item, as the phase editor's season finder offers) is
+    ''' the one the plan grid lists when the phase is opened again (the grid read it as a row of table temporada: blank).</summary>
+    <Fact>
+    Public Sub PlaneamientoBATemporadaGrabadaEnProductoBAEsLaDeLaGrillaDelPlan()
+        Dim plan = CInt(Ejecutar("INSERT INTO plan (titulo, tipo_plan, codigo_estado) VALUES ('PLAN BA 202', 'R', '01') RETURNING idplan"))
+        Dim linea = CInt(Ejecutar("INSERT INTO plan_ba (idplan, fase, nombre_estilo, tallas, idcategoria, idlinea, idsublinea) VALUES (@p, 1, 'ESTILO UNO', 'S-M-L', 1, 1, 1) " &
+                                  "RETURNING idplan_ba", "@p", plan))
+        Try
+            EnProductoBA(plan, linea, Sub(f)
+                                          Ctl(f, "cboTemporada").Codigo = "8"
+                                          Ctl(f, "cbMarca").EditValue = 1
+                                          Ctl(f, "txtCurva").EditValue = "1-2-1"
+                                          Ctl(f, "cboProveedor").Codigo = "2"
+                                          Ctl(f, "cboHecho").Codigo = "896"
+                                          Ctl(f, "cboTipoCompra").Codigo = "915"
+                                          If CStr(Ctl(f, "txtSecuencia").EditValue) = "" Then Ctl(f, "txtSecuencia").EditValue = "001"
+                                          Ctl(f, "btnGrabar").PerformClick()
+                                      End Sub, True)
+            Using pantalla As New Planeamiento_BA With {.IdPlan = plan, .NroFase = 1, .Roles = "BRAND MANAGER BA", .EsEdicion = "S", .esImportacionDesdeExcel = "S", .tipoEdicion = "F"}
+                pantalla.Show()
+                Assert.Equal("VERANO", Ctl(pantalla, "gvDetalle").GetRowCellValue(0, "temporada").ToString())
+            End Using
+        Finally
+            Ejecutar("DELETE FROM plan_ba WHERE idplan = @p", "@p", plan)
+            Ejecutar("DELETE FROM plan WHERE idplan = @p", "@p", plan)
+        End Try
+    End Sub
+
     ''' <summary>Opens the plan as PlanLista's Editar Fase opens a sheet's plan, double-clicks the line and, once ProductoBA shows, hands it to
     ''' accion; with grabar, the plan is saved after.</summary>
     Private Shared Sub EnProductoBA(plan As Integer, linea As Integer, accion As Action(Of ProductoBA), grabar As Boolean)
