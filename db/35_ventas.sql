@@ -177,6 +177,9 @@ ALTER TABLE mb_demo.sri_autorizacion ADD COLUMN IF NOT EXISTS punto_emision int 
 
 -- The Ecuador sale's SRI authorisation, establishment and emission point (Tran_Documento_Venta_Ecuador_Edit reopens the sale by them).
 ALTER TABLE mb_demo.cabecera_documento ADD COLUMN IF NOT EXISTS autorizacion varchar(50), ADD COLUMN IF NOT EXISTS numero_establecimiento int, ADD COLUMN IF NOT EXISTS numero_punto_emision int;
+-- A credit note's SUNAT note type (Reg. Doc. Ventas' reason, 01 ANULACION DE LA OPERACION ... 07 DEVOLUCION POR ITEM), apart from tipo_notacredito,
+-- the POS note's type (1 Cambio, 2 Devolucion, 3 Acreditacion, 4 Igual Padre) that the POS checks a note by.
+ALTER TABLE mb_demo.cabecera_documento ADD COLUMN IF NOT EXISTS codigotiponota varchar(2);
 
 -- The exit (a guide, a consignment) each sale line comes from, which gives it back when the sale is annulled or deleted (Kardex_BL.DevolverGuias).
 ALTER TABLE mb_demo.detalle_documento ADD COLUMN IF NOT EXISTS idkardex int DEFAULT 0;

@@ -173,6 +173,11 @@ Public Class Principal
                 pantalla.IdSucursal = ConfigurationManager.AppSettings("idsucursal")
                 pantalla.Codigo_Banco = ConfigurationManager.AppSettings("codigo_banco")
                 pantalla.Cuenta_Banco = ConfigurationManager.AppSettings("cuenta_banco")
+            Case "Periodo"
+                ' As its callers give it: the current period and today's date.
+                pantalla.Anio_Contable = Today.Year
+                pantalla.Mes_Contable = Today.Month
+                pantalla.Fecha = Today
             Case "InventarioEdit"
                 Return Elegir(pantalla, Busqueda.TomasInventario, True)
             Case "Tran_Cuentas_x_Cobrar_DetalleDoc"

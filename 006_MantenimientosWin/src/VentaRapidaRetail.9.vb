@@ -189,6 +189,7 @@ Partial Public Class VentaRapidaRetail
         ' guard.
         entidad.Idcategoria = IIf(IsDBNull(detalle("idcategoria")), 0, detalle("idcategoria"))
         entidad.TemporadaIdItem = IIf(IsDBNull(detalle("TemporadaIdItem")), 0, detalle("TemporadaIdItem"))
+        entidad.IdCaracteristica = entidad.TemporadaIdItem
         entidad.TipoCompraIdItem = IIf(IsDBNull(detalle("TipoCompraIdItem")), 0, detalle("TipoCompraIdItem"))
         entidad.Idlinea = IIf(IsDBNull(detalle("idlinea")), 0, detalle("idlinea"))
         entidad.Codigo_padre = IIf(IsDBNull(detalle("codigo_padre")), String.Empty, detalle("codigo_padre"))

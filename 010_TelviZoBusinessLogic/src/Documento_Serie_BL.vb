@@ -6,11 +6,12 @@ Public Class Documento_Serie_BL
         "a.flag_predeterminado, a.tipo_impresion, a.idplantilla, a.cuenta_banco, a.codigo_banco, a.codigo_estado, a.idauditoria"
 
     ''' <summary>Active series of the document (numero_serie, serie, numero_actual ..., archivo: the layout of its print
-    ''' template), preferred first; Filtro is given SQL over alias a; IdEmpresa 0 means any company.</summary>
+    ''' template), preferred first; Filtro is given SQL over alias a; IdEmpresa 0 means any company. The document may come quoted
+    ''' as for SQL text ('003', as the quick sale's payment by credit note gives it).</summary>
     Public Shared Function Lista_CB(ByVal Codigo_Documento As String, ByVal Filtro As String, ByVal IdEmpresa As Object) As DataTable
         Return Datos.Tabla("SELECT " & Columnas & ", (SELECT p.archivo FROM plantilla p WHERE p.idplantilla = a.idplantilla) AS archivo FROM documento_serie a WHERE a.codigo_documento = @doc AND a.codigo_estado = '01' " &
                            "AND (@e = 0 OR a.idempresa = @e)" & Datos.Filtro(Filtro) & " ORDER BY a.flag_predeterminado DESC, a.numero_serie",
-                           "@doc", Codigo_Documento, "@e", CInt(Val(If(IdEmpresa, 0))))
+                           "@doc", Replace(Codigo_Documento, "'", ""), "@e", CInt(Val(If(IdEmpresa, 0))))
     End Function
 
     ''' <summary>The series filled (NumeroActual is the last number used: the next document takes NumeroActual + 1);

@@ -189,13 +189,13 @@ Public Class Documento_Transaccion_BL
                 "idvendedor, documento_ref, idtransaccion_referencia, glosa, comentario, idvoucher, iddistribucion, idproyecto, numero_unico, flag_afecta_inventario, flag_consignacion, " &
                 "flag_pos, flag_notacredito, flag_enviado, flag_percepcion, importe_percepcion, usuario_creacion, maquina_creacion, idauditoria, autorizacion, numero_establecimiento, numero_punto_emision, fecha_entrega, flag_precio_imponible, importe_afecto, importe_transporte, " &
                 "flagventainafecta, flagtransferenciagratuita, codigo_motivo, idmovimiento, modo_impresion, referencia, flag_igv_diferido, porc_percepcion, idpromocion, idcanal, " &
-                "motivo_sunat, tipo_notacredito, codigo_documento_ref) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
+                "motivo_sunat, codigotiponota, codigo_documento_ref) VALUES (@IdEmpresa, @IdSucursal, @IdAlmacen, @Codigo_Documento, @Numero_Serie, @Numero_Documento, " &
                 "@doc, @Fecha_Documento, @Fecha_Vencimiento, @IdPersona, @Tipo_Persona, @Nombre, @RucCliente, @Tipo_Identidad_Sunat, @Direccion, @Direccion_Entrega, @Codigo_Moneda, " &
                 "@Tipo_Cambio, @Codigo_ForPag, @Porc_Impuesto, @Importe_SubTotal, @Importe_IGV, @Importe_Descuento, @Importe_Inafecto, @Importe_Total, @Porc_Descuento, @Codigo_Estado, " &
                 "@Codigo_Banco, @Cuenta_Banco, @IdVendedor, @Documento_Referencia, @IdTransaccion_Origen, @Glosa, @Comentario, @IdVoucher, @IdDistribucion, @IdProyecto, @Numero_Unico, " &
                 "COALESCE(@Flag_Afecta_Inventario, 'N'), COALESCE(@Flag_consignacion, 'N'), 'N', (SELECT COALESCE(MAX(flag_notacredito), 'N') FROM documento WHERE codigo_documento = @Codigo_Documento), 'N', COALESCE(@flag_percepcion, 'N'), @importe_percepcion, @usuario, @maquina, @IdAuditoria, @Autorizacion, @Numero_Establecimiento, @Numero_Punto_Emision, " &
                 "@Fecha_Entrega, @Flag_Precio_Imponible, @Importe_SubTotal, @Importe_transporte, @FlagVentaInafecta, @FlagTransferenciaGratuita, @Codigo_motivo, @Idmovimiento, @modo_impresion, " &
-                "@Referencia, @Flag_IGV_Diferido, @porc_percepcion, @idpromocion, @idcanal, @Glosa_SUNAT, COALESCE(@CodigoTipoNota, 0), @Codigo_Documento_Referencia_SUNAT)",
+                "@Referencia, @Flag_IGV_Diferido, @porc_percepcion, @idpromocion, @idcanal, @Glosa_SUNAT, @CodigoTipoNota, @Codigo_Documento_Referencia_SUNAT)",
                 Datos.DeBE(BE, "@doc", Format(BE.Numero_Serie, "000") & "-" & BE.Numero_Documento, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
             Lineas(l, BE, BEMovimientos)
             ' The series moves on to the number used, as the POS sale's does.

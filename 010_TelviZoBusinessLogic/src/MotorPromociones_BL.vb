@@ -356,7 +356,7 @@ Public Class MotorPromociones_BL
                                                                        "FROM motor_promocion_producto WHERE idmotor = @id AND lista IN ('B', 'N')", "@id", id)
             BE.PRODUCTO2 = Datos.Lista(Of MotorPromocionesProductos2_BE)("SELECT codigo_producto, descuento, precio_oferta FROM motor_promocion_producto WHERE idmotor = @id AND lista = '2'", "@id", id)
             BE.MARCAS = Datos.Lista(Of MotorPromociones_BE.MarcasBE)("SELECT codigo_marca AS idmarca FROM motor_promocion_marca WHERE idmotor = @id", "@id", id)
-            BE.CARACTERISTICAS = Datos.Lista(Of MotorPromociones_BE.CaracteristicasBE)("SELECT x.idmotor_parametro AS id, i.idcaracteristica, c.caracteristica AS nombre_caracteristica, " &
+            BE.CARACTERISTICAS = Datos.Lista(Of MotorPromociones_BE.CaracteristicasBE)("SELECT x.idmotor_parametro AS id, x.valor AS idcaracteristica, c.caracteristica AS nombre_caracteristica, " &
                 "x.valor AS idlistaitems, i.item AS idvalorcaracteristica, cl.idlinea FROM motor_promocion_parametro_caracteristica x LEFT JOIN caracteristica_item i ON i.iditem = x.valor " &
                 "LEFT JOIN caracteristica c ON c.idcaracteristica = i.idcaracteristica LEFT JOIN motor_promocion_categoria_linea cl ON cl.idmotor = x.idmotor " &
                 "WHERE x.idmotor = @id", "@id", id) ' one per line of the promotion: a season counts on the promotion's lines

@@ -1096,12 +1096,14 @@ Public Class PantallasFinanzasTests
     End Sub
 
     ''' <summary>Reg. Doc. Ventas: a credit note (003) for TORTEVEX against its invoice, its SUNAT reason answered (07 DEVOLUCION POR ITEM), keeps the
-    ''' reason, its type and the invoice's SUNAT code; TipoNotaCredito (83) lists the note with its Tipo.</summary>
+    ''' reason, its SUNAT type (codigotiponota: the POS note type, tipo_notacredito, stays 0, so the POS takes no such note as a Cambio) and the
+    ''' invoice's SUNAT code; TipoNotaCredito (83) lists the note.</summary>
     <Fact>
     Public Sub NotaDeCreditoGuardaSuTipoYMotivoSunat()
         Dim factura = VentaAlCredito(118D, persona:=774)
         Dim id = NotaEnRegDocVentas("003", "07", factura.IdTransaccion, Sub(F) Ctl(F, "busAlmacen").EditValue = 1)
-        Assert.Equal(7, CInt(Documento_Transaccion_BL.traerTiposNC(Nothing, Nothing, "a.idtransaccion=" & id).Rows(0)("tipo_notacredito")))
+        Assert.Equal(0, CInt(Documento_Transaccion_BL.traerTiposNC(Nothing, Nothing, "a.idtransaccion=" & id).Rows(0)("tipo_notacredito")))
+        Assert.Equal("07", CStr(Ejecutar("SELECT codigotiponota FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)))
         Assert.Equal("01", CStr(Ejecutar("SELECT codigo_documento_ref FROM cabecera_documento WHERE idtransaccion = @id AND motivo_sunat <> ''", "@id", id)))
     End Sub
 

@@ -241,6 +241,41 @@ Public Class PantallasPuntoVentaTests
         End Try
     End Sub
 
+    ''' <summary>The same promotion of the season VERANO in Venta Rápida (93): the seeded jean of that season gets its discount, a product of no
+    ''' season none (the sale's lines gave the promotion no season to compare, so the jean got 0%).</summary>
+    <Fact>
+    Public Sub Venta_rapida_descuenta_la_promocion_de_temporada_solo_al_producto_de_esa_temporada()
+        Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL
+        Dim verano = CInt(Ejecutar("SELECT i.iditem FROM caracteristica c JOIN caracteristica_item i ON i.idcaracteristica = c.idcaracteristica WHERE c.identificador = 'TEMPORADAS' AND i.item = 'VERANO'"))
+        Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = "VERANO 93 PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01",
+            .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1), .PORC_DESCUENTO_MINIMO = 15}
+        Dim Parametros = BL.TraerParametros(0)
+        Dim p = Parametros.NewRow()
+        p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_TEMPORADAS") = "S"
+        Parametros.Rows.Add(p)
+        Dim Temporadas = BL.TraerParametrosCaracteristicas(0, 0)
+        Temporadas.Rows.Add(0, 1, verano)
+        Dim Sucursales = BL.TraerSucursales(0)
+        Sucursales.Rows.Add(0, 1, 1)
+        Assert.True(BL.Nuevo(BE, Parametros, Temporadas, Sucursales, BL.TraerCategoriasLineas(0), BL.TraerDNI(0), BL.TraerConvenios(0), BL.TraerMarcas(0),
+                             BL.TraerProductos(0), BL.TraerProductosListaNegra(0), BL.TraerCombo(0), BL.TraerGrupo(0), BL.TraerCategoriasLineas2(0), BL.TraerProductos2(0), BL.TraerFormaPago(0)))
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+                Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                Ctl(pantalla, "busGeneral").Codigo = "2000100001"
+                Dim lineas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)
+                Dim jean = lineas.Select("codigo_producto = '" & Venta.Producto & "'").Single(), otro = lineas.Select("codigo_producto = '2000100001'").Single()
+                Assert.Equal(BE.IDMOTOR, CInt(jean("idmotor")))
+                Assert.Equal(15D, CDec(jean("porc_descuento")))
+                Assert.Equal(0D, CDec(otro("porc_descuento")))
+            End Using
+        Finally
+            BL.Eliminar(BE.IDMOTOR)
+        End Try
+    End Sub
+
     ''' <summary>A new loan of assets (Comodato > Nuevo) and the asset form: header fields with their captions above the grid, the bar on its dock.</summary>
     <Fact>
     Public Sub Comodato_y_activo_muestran_la_cabecera_y_su_barra()
