@@ -1025,8 +1025,9 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
-    ''' <summary>Reg. Doc. Ventas: an invoice for customer 774 of the products and quantities given, each line added through the line dialog, saved; its id.</summary>
-    Private Shared Function VentaEnRegDocVentas(ParamArray productos() As (String, Decimal)) As Integer
+    ''' <summary>Reg. Doc. Ventas: an invoice for customer 774 of the products and quantities given, each line added through the line dialog, saved; its id.
+    ''' antes, when given, readies the screen before the lines are added.</summary>
+    Private Shared Function VentaEnRegDocVentas(antes As Action(Of Tran_Documento_Venta_Edit), ParamArray productos() As (String, Decimal)) As Integer
         Dim lineas As New Queue(Of (String, Decimal))(productos)
         Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "001", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
@@ -1040,6 +1041,7 @@ Public Class PantallasFinanzasTests
             F.Show()
             Ctl(F, "busCliente").Codigo = "774"
             Ctl(F, "cboMotivo").EditValue = "01"
+            antes?.Invoke(F)
             t.Start()
             For Each p In productos
                 Ctl(F, "btnAgregar").PerformClick()
@@ -1055,7 +1057,7 @@ Public Class PantallasFinanzasTests
     <Fact>
     Public Sub VentaGrabadaGuardaElCostoDeSusLineas()
         Dim costos = {"2000100001", "3000100001"}.Select(Function(p) CDec(Ejecutar("SELECT costo_unitario FROM busqueda_producto WHERE codigo_producto = @p", "@p", p))).ToArray()
-        Dim id = VentaEnRegDocVentas(("2000100001", 2D), ("3000100001", 4D))
+        Dim id = VentaEnRegDocVentas(Nothing, ("2000100001", 2D), ("3000100001", 4D))
         Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = id, .Codigo_documento = "001", .Flag_consignacion = "N"}
             F.Show()
             Assert.Equal(costos, DirectCast(Ctl(F, "gcDetalle").DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("costo_unitario"))).ToArray())
@@ -1111,11 +1113,24 @@ Public Class PantallasFinanzasTests
     ''' unit cost, as the quick sale's exit carries it (its exit stored 0, so Kardex (233) valued the sale at nothing and its average drifted).</summary>
     <Fact>
     Public Sub VentaGrabadaSacaSusLineasDelAlmacenASuCosto()
-        Dim id = VentaEnRegDocVentas(("2000100001", 2D), ("3000100001", 4D))
+        Dim id = VentaEnRegDocVentas(Nothing, ("2000100001", 2D), ("3000100001", 4D))
         Dim costo = Function(sql As String) {1, 2}.Select(Function(s) CDec(Ejecutar(sql, "@id", id, "@s", s))).ToArray()
         Dim lineas = costo("SELECT cantidad * costo_unitario FROM detalle_documento WHERE idtransaccion = @id AND secuencia = @s")
         Assert.All(lineas, Sub(c) Assert.True(c > 0))
         Assert.Equal(lineas, costo("SELECT d.costo_movimiento FROM detalle_kardex d JOIN cabecera_documento c ON c.idkardex = d.idkardex WHERE c.idtransaccion = @id AND d.secuencia = @s"))
+    End Sub
+
+    ''' <summary>Reg. Doc. Ventas: an invoice of ZAPATILLA typed at another rate (3.80) than its goods entered at takes them out of the warehouse at its
+    ''' dollar average, and its credit note (003) brings them back at that dollar cost (both took the cost in soles at the document's rate, so Kardex (233)'s
+    ''' dollar average moved).</summary>
+    <Fact>
+    Public Sub VentaAOtroTipoDeCambioSaleAlPromedioEnDolares()
+        Dim promedio = Kardex_BL.buscarCostoPorProductoMoneda("2000100001", 1, "002")
+        Dim id = VentaEnRegDocVentas(Sub(F) Ctl(F, "txtTipoCambio").EditValue = 3.8D, ("2000100001", 2D))
+        Dim nota = NotaEnRegDocVentas("003", "07", id, Sub(F) Ctl(F, "busAlmacen").EditValue = 1)
+        Dim dolares = Function(t As Integer) CDec(Ejecutar("SELECT d.costo_movimientod FROM detalle_kardex d JOIN cabecera_documento c ON c.idkardex = d.idkardex WHERE c.idtransaccion = @t", "@t", t))
+        Assert.Equal(Math.Round(2 * promedio, 6), dolares(id))
+        Assert.Equal(dolares(id), dolares(nota))
     End Sub
 
 End Class
