@@ -356,7 +356,7 @@ WHERE NOT EXISTS (SELECT 1 FROM mb_demo.plantilla WHERE idtipo = 5008);
 INSERT INTO mb_demo.plantilla (idtipo, plantilla, archivo, flag_predeterminado)
 SELECT 5063, 'ORDEN DE COMPRA EXTERIOR', $$<?xml version="1.0" encoding="utf-8"?>
 <XtraReport DataMember="" Landscape="false" DisplayName="Orden de compra">
-  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="120">
+  <Control Type="ReportHeaderBand" Name="ReportHeader" Text="" Visible="true" X="0" Y="0" Width="0" Height="140">
     <Control Type="XRLabel" Name="lb_documento" Text="" Visible="true" X="0" Y="0" Width="650" Height="20">
       <Expression Event="BeforePrint" Property="Text" Value="'Orden de compra Nro: ' + [documento]" />
     </Control>
@@ -374,6 +374,9 @@ SELECT 5063, 'ORDEN DE COMPRA EXTERIOR', $$<?xml version="1.0" encoding="utf-8"?
     </Control>
     <Control Type="XRLabel" Name="lb_moneda_oc" Text="" Visible="true" X="0" Y="100" Width="650" Height="20">
       <Binding Property="Text" Member="moneda_oc" Format="" Parameter="" />
+    </Control>
+    <Control Type="XRLabel" Name="lb_usuario_aprobador" Text="" Visible="true" X="0" Y="120" Width="650" Height="20">
+      <Binding Property="Text" Member="usuario_aprobador" Format="" Parameter="" />
     </Control>
   </Control>
   <Control Type="DetailBand" Name="Detail" Text="" Visible="true" X="0" Y="0" Width="0" Height="20">

@@ -244,7 +244,7 @@ Partial Public Class Tran_Orden_Compra_Edit
                         ' table.
                         dtRuta = Compra_Orden_BL.rutaAprobacion(BE.Idbandeja)
                         For Each drRuta As DataRow In dtRuta.Select("requerido='S'")
-                            dr.Item("usuario_aprobador") = drRuta("nombre") & vbNewLine
+                            dr.Item("usuario_aprobador") = dr.Item("usuario_aprobador") & drRuta("nombre") & vbNewLine
                         Next
                     End If
                 Else

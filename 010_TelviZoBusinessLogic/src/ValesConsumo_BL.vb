@@ -4,9 +4,10 @@ Public Class ValesConsumo_BL
 
     Private Const Columnas As String = "SELECT v.idvale, v.numero_vale, v.idpersona, v.acreedor, v.importe, v.idmotivo, m.motivo, v.codigo_moneda, v.codigo_estado, e.estado, " &
         "v.flag_aplicado, v.fecha_emision, v.fecha_caducidad, v.idtransaccion, v.flag_automatico, v.idpromocion_cruzada, v.porc_vale, v.idtransaccion_aplicacion, " &
-        "v.tienda_aplicacion, v.tienda_aplicacion AS sucursal_aplicacion, v.documento_aplicacion, v.importe_aplicado, v.fecha_aplicacion, v.acreedor AS persona, " &
+        "v.tienda_aplicacion, v.tienda_aplicacion AS sucursal_aplicacion, v.documento_aplicacion, v.importe_aplicado, v.fecha_aplicacion, p.persona, s.sucursal, " &
         "r.documento AS documento_referencia, v.idauditoria FROM vales_consumo v LEFT JOIN vales_motivo m ON m.idmotivo = v.idmotivo " &
-        "LEFT JOIN estado e ON e.codigo_estado = v.codigo_estado LEFT JOIN cabecera_documento r ON r.idtransaccion = v.idtransaccion"
+        "LEFT JOIN estado e ON e.codigo_estado = v.codigo_estado LEFT JOIN cabecera_documento r ON r.idtransaccion = v.idtransaccion " &
+        "LEFT JOIN persona p ON p.idpersona = v.idpersona LEFT JOIN m_sucursales s ON s.idsucursal = v.idsucursal"
 
     ''' <summary>Issues the voucher(s) of BE (cantidad_vales, at least one); True when issued.</summary>
     Public Shared Function nuevo(ByVal BE As ValesConsumo_BE) As Boolean

@@ -5,7 +5,7 @@ Imports DevExpress.XtraReports.UI
 Public Class RptOrdenCompra
     Inherits ReporteBase
     Public Sub New()
-        Disenar("Orden de compra", "documento,fecha,fecha_entrega,proveedor,proveedor_representante_ruc,proveedor_direccion,forma_pago,condicion_pago,moneda_oc,almacen_abreviado,solicitante", "item,codigo_producto,producto,um,cantidad,precio_unitario,det_importe_total", "", "cab_importe_subtotal,cab_importe_descuento,cab_importe_impuesto,cab_importe_total,numeros_letras,cab_observacion")
+        Disenar("Orden de compra", "documento,fecha,fecha_entrega,proveedor,proveedor_representante_ruc,proveedor_direccion,forma_pago,condicion_pago,moneda_oc,almacen_abreviado,solicitante,usuario_aprobador", "item,codigo_producto,producto,um,cantidad,precio_unitario,det_importe_total", "", "cab_importe_subtotal,cab_importe_descuento,cab_importe_impuesto,cab_importe_total,numeros_letras,cab_observacion")
     End Sub
 End Class
 

@@ -63,6 +63,45 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
+    ''' <summary>An order of two lines sent to its approval route (VENTAS required), Imprimir: the print shows the route's approver through the
+    ''' report's own layout (a local order's Orden_Compra 5009, made in Plantillas) and through the seeded foreign one (5063) (issue 207).</summary>
+    <Fact>
+    Public Sub OrdenEnviadaAAprobacionImprimeSuAprobador()
+        Dim orden As New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
+            .area_trabajo = "1", .Solicitante = "ADMIN", .Local_Exterior = "L", .Detalles = New List(Of Compra_Orden_BE.DetalleBE)}
+        For Each p In {({"1000100001", "JEAN CLASICO AZUL 30"}), ({"1000100002", "JEAN CLASICO NEGRO 32"})}
+            orden.Detalles.Add(New Compra_Orden_BE.DetalleBE With {.Codigo_Producto = p(0), .Descripcion_Articulo = p(1), .Marca = "", .Obs = "", .Cantidad = 2, .Precio_Unitario = 25, .Precio_Total = 50, .Codigo_UniMed = "01", .idalmacen = 1})
+        Next
+        Dim id = Compra_Orden_BL.Nuevo(orden, Nothing, Nothing)
+        Dim ruta As New DataTable
+        ruta.Columns.Add("codigo_usuario") : ruta.Columns.Add("requerido") : ruta.Columns.Add("nivel")
+        ruta.Rows.Add("VENTAS", "S", 1)
+        Assert.True(Compra_Orden_BL.envioAprobacionMultiple("013", id, 1, 0, ruta))
+        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list of templates colours its rows by them
+        Try
+            Using lista As New Man_Plantilla
+                lista.Show()
+                Ctl(lista, "cbPlantilla").EditValue = General.ePlantilla.Orden_Compra
+                lista.Nuevo()
+                Dim plantilla = Application.OpenForms.OfType(Of Man_Plantilla_Edit).Single()
+                Ctl(plantilla, "txtPlantilla").EditValue = "ORDEN T207"
+                plantilla.Grabar()
+            End Using
+            Using pantalla As New Tran_Orden_Compra_Edit With {.Id_Registro = id}
+                pantalla.Show()
+                For Each tipo In {"L", "E"}
+                    Ctl(pantalla, "rgLocalExterior").EditValue = tipo
+                    pantalla.Imprimir("N")
+                    Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(v) v.Text = "Orden de compra")
+                    Assert.Contains("USUARIO DE VENTAS", vista.Controls.OfType(Of TextBox).Single().Text)
+                    vista.Close()
+                Next
+            End Using
+        Finally
+            Ejecutar("DELETE FROM plantilla WHERE plantilla = 'ORDEN T207'")
+        End Try
+    End Sub
+
     ''' <summary>Solicitudes > Nuevo with two picked products: the lines keep their purchase code, and the request Grabar saves
     ''' (no state given) is listed among the pending ones with both lines.</summary>
     <Fact>

@@ -397,7 +397,7 @@ namespace DevExpress.XtraEditors
         public override void ShowPopup()
         {
             if (IsPopupOpen || Properties.ReadOnly || !RaiseQueryPopUp() || IsPopupOpen) return;
-            var month = new MonthGrid(EditValue is DateTime d ? d : DateTime.Today) { Font = Font };
+            var month = new MonthGrid(EditValue is DateTime d && d != Properties.NullDate ? d : DateTime.Today) { Font = Font };
             month.Picked += (s, e) => { Push(month.Value.Add(WithTime && EditValue is DateTime t ? t.TimeOfDay : TimeSpan.Zero)); ClosePopup(); };
             drop = new ToolStripDropDown { Padding = Padding.Empty };
             drop.Items.Add(new ToolStripControlHost(month) { AutoSize = false, Size = month.Size, Margin = Padding.Empty, Padding = Padding.Empty });

@@ -390,6 +390,7 @@ namespace DevExpress.XtraEditors.Repository
             if (RepositoryItemLookUpEditBase.SameKey(value, ValueUnchecked)) return CheckState.Unchecked;
             if (value is bool b) return b ? CheckState.Checked : CheckState.Unchecked;
             if (value == null || value is DBNull) return NullStyle == StyleIndeterminate.Unchecked ? CheckState.Unchecked : CheckState.Indeterminate;
+            if (!(ValueChecked is bool)) return CheckState.Unchecked;   // a value other than the column's own checked/unchecked ones
             try { return Convert.ToDecimal(value) != 0 ? CheckState.Checked : CheckState.Unchecked; } catch (Exception) { }
             return CheckState.Indeterminate;
         }

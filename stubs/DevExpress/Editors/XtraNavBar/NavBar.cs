@@ -115,8 +115,10 @@ namespace DevExpress.XtraNavBar
         {
             if (initializing || !IsHandleCreated) return;
             list.SuspendLayout();
-            foreach (Control c in list.Controls) c.Dispose();
+            var old = new Control[list.Controls.Count];
+            list.Controls.CopyTo(old, 0);
             list.Controls.Clear();
+            BeginInvoke((Action)(() => { foreach (var c in old) c.Dispose(); }));   // after the click of a link label that may still be running
             int w = Math.Max(40, list.ClientSize.Width - 4);
             foreach (var g in Groups)
             {

@@ -546,7 +546,7 @@ namespace DevExpress.XtraPivotGrid
         public void EndUpdate() { if (building > 0) building--; RefreshData(); }
         public void BeginInit() { }
         public void EndInit() => RefreshData();
-        public void ShowPrintPreview() { }
+        public void ShowPrintPreview() => new DevExpress.XtraPrinting.PrintableComponentLink(new DevExpress.XtraPrinting.PrintingSystem()) { Component = this }.ShowPreview();
 
         public void ExportToXls(string filePath) { GetShownData(out var h, out var r, false); DevExpress.XtraExport.GridExporter.Write(filePath, h, r, false); }
         public void ExportToXls(string filePath, object options) => ExportToXls(filePath);

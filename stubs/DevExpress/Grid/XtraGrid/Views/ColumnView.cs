@@ -209,6 +209,8 @@ namespace DevExpress.XtraGrid.Views.Base
         void OnListChanged(object sender, ListChangedEventArgs e)
         {
             if (lockRefresh > 0) return;
+            // A list filled on a worker thread: the grid is rebuilt on its own thread, as the pivot grid does.
+            if (GridControl != null && GridControl.InvokeRequired) { GridControl.BeginInvoke((Action<object, ListChangedEventArgs>)OnListChanged, sender, e); return; }
             if (e.ListChangedType == ListChangedType.PropertyDescriptorAdded || e.ListChangedType == ListChangedType.PropertyDescriptorDeleted
                 || e.ListChangedType == ListChangedType.PropertyDescriptorChanged)
                 properties = list is ITypedList tl ? tl.GetItemProperties(null) : ListBindingHelper.GetListItemProperties(list);
