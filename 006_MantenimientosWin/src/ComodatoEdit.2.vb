@@ -75,8 +75,6 @@ Partial Public Class ComodatoEdit
                 ' A new record asks for the details of id 0, the same value that marks it as new.
                 TB = Comodato_BL.listaDetallesPorID(0)
                 GridControl1.DataSource = TB
-                ' This adds columns to TB, so it must run after TB is assigned; calling it twice
-                ' on the same table would fail on duplicate column names.
                 personaliza_grilla()
                 ' A new record starts with audit id 0 even if the caller set one.
                 Idauditoria = Nothing
@@ -171,27 +169,14 @@ Partial Public Class ComodatoEdit
 
 
     ''' <summary>
-    ''' This adds the integer columns cajas and botellas to TB and swaps the quantity column for
-    ''' them, for system-level users only.
+    ''' This swaps the quantity column for the cajas and botellas columns of TB, for system-level
+    ''' users only.
     ''' </summary>
     Public Sub personaliza_grilla()
         If CredencialSistema = eCredencial.Sistemas Then
             ColCantidad.Visible = False
             ColCajas.Visible = True
             ColBotellas.Visible = True
-            Dim column As New DataColumn
-            column.DataType = Type.GetType("System.Int32")
-            column.ColumnName = "cajas"
-            TB.Columns.Add(column)
-            ' AcceptChanges marks every row of TB as Unchanged, so any row edits made before this
-            ' call no longer show as pending.
-            TB.AcceptChanges()
-
-            column = New DataColumn
-            column.DataType = Type.GetType("System.Int32")
-            column.ColumnName = "botellas"
-            TB.Columns.Add(column)
-            TB.AcceptChanges()
         End If
     End Sub
 

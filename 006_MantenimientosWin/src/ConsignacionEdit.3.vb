@@ -44,7 +44,6 @@ Partial Public Class ConsignacionEdit
                 BE_Kardex.Flag_consignacion = Flag_consignacion
 
                 ' Loading with ids 0 gives an empty detail table with the right columns.
-                ' personalizar runs after this because it may add columns to TB.
                 TB = Kardex_BL.Listar_Todos_Detalles(0, 0)
                 ' personalizar runs after the project visibility setting, so its SysJalneLin
                 ' branch overrides the flag_requiere_proyecto choice.
@@ -137,11 +136,6 @@ Partial Public Class ConsignacionEdit
                 ColCantidad.Visible = False
                 ColCajas.Visible = True
                 ColBotellas.Visible = True
-                ' These columns exist only on tables that went through this branch. The cajas and
-                ' botellas reads and writes elsewhere depend on them.
-                TB.Columns.Add("cajas", GetType(Integer))
-                TB.Columns.Add("botellas", GetType(Integer))
-                TB.AcceptChanges()
 
             Case eCredencial.Antojitos, eCredencial.AntojitosPremier, eCredencial.AntojitosDistribucion, eCredencial.AntojitosDelivery
                 ' This needs at least one format condition defined on the grid view.

@@ -84,7 +84,6 @@ Partial Public Class ControlActivosEdit
                 ' Id 0 is passed because no saved loan exists yet.
                 TB = Comodato_BL.listaDetallesPorID(0)
                 GridControl1.DataSource = TB
-                ' Called after TB is loaded, because it adds columns to that table.
                 personaliza_grilla()
                 Idauditoria = 0
                 Me.busDocumento.Filtro = " codigo_documento in ('033','034') "
@@ -130,8 +129,6 @@ Partial Public Class ControlActivosEdit
                 End If
 
                 If CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.Sem2puntoO Then
-                    ' Must run before the loop below, which writes to the cajas and botellas
-                    ' columns this call creates.
                     personaliza_grilla()
                     For Each row As DataRow In TB.Rows
                         Dim Icajas, IBotellas As Decimal
@@ -184,29 +181,14 @@ Partial Public Class ControlActivosEdit
     End Sub
 
     ''' <summary>
-    ''' Adds Int32 columns cajas and botellas to TB, only under this credential. TB must already be
-    ''' loaded, and this runs once per table, because DataTable rejects a second column with the
-    ''' same name.
+    ''' Shows the cajas and botellas columns of TB in place of the quantity, only under this
+    ''' credential.
     ''' </summary>
     Sub personaliza_grilla()
         If CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.Sem2puntoO Then
             ColCantidad.Visible = False
             ColCajas.Visible = True
             ColBotellas.Visible = True
-
-            Dim pru As New DataColumn
-            pru.DataType = System.Type.GetType("System.Int32")
-            pru.ColumnName = "cajas"
-            TB.Columns.Add(pru)
-            ' AcceptChanges marks every existing row Unchanged, so earlier pending edits in TB are
-            ' no longer tracked as changes.
-            TB.AcceptChanges()
-
-            pru = New DataColumn
-            pru.DataType = System.Type.GetType("System.Int32")
-            pru.ColumnName = "botellas"
-            TB.Columns.Add(pru)
-            TB.AcceptChanges()
         End If
 
 

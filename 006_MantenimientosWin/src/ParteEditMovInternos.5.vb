@@ -107,7 +107,6 @@ Partial Public Class ParteEditMovInternos
 
 
     Public Sub personaliza()
-        Dim dc As DataColumn
         Select Case TelviZo.BusinessEntities.General.CredencialSistema
             Case TelviZo.BusinessEntities.General.eCredencial.piscos
 
@@ -135,34 +134,6 @@ Partial Public Class ParteEditMovInternos
                 Me.colCodigoCaja.Visible = True
                 colStock.Visible = False
                 Me.colObservaciones.Visible = False
-
-                ' These columns are added to TB on every call, so calling this twice with this
-                ' credential throws on the duplicate column names. AcceptChanges also commits any
-                ' pending row edits in TB.
-                dc = New DataColumn
-                dc.DataType = System.Type.GetType("System.Int32")
-                dc.ColumnName = "cajas"
-                TB.Columns.Add(dc)
-                TB.AcceptChanges()
-
-                dc = New DataColumn
-                dc.DataType = System.Type.GetType("System.Int32")
-                dc.ColumnName = "botellas"
-                TB.Columns.Add(dc)
-                TB.AcceptChanges()
-
-                dc = New DataColumn
-                dc.DataType = System.Type.GetType("System.String")
-                dc.ColumnName = "codigo_botella"
-                TB.Columns.Add(dc)
-                TB.AcceptChanges()
-
-
-                dc = New DataColumn
-                dc.DataType = System.Type.GetType("System.String")
-                dc.ColumnName = "codigo_caja"
-                TB.Columns.Add(dc)
-                TB.AcceptChanges()
 
                 ' The box and bottle stock columns are shown only when creating a new document of
                 ' type "005".

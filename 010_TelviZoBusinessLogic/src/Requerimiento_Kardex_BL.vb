@@ -44,7 +44,7 @@ Public Class Requerimiento_Kardex_BL
         Return CDate(If(Datos.Escalar("SELECT MAX(fecha_requerimiento) FROM requerimiento_kardex WHERE codigo_estado <> '05'"), Now))
     End Function
 
-    ''' <summary>Saves a new requirement (pending, numbered per document); Transferencia marks a transfer requirement. Returns its id.</summary>
+    ''' <summary>Saves a new requirement (pending unless its state and approval flag are given, numbered per document); Transferencia marks a transfer requirement. Returns its id.</summary>
     Public Shared Function Nuevo(ByVal BE As Requerimiento_Kardex_BE, Optional ByVal Transferencia As Boolean = False) As Integer
         Using l As New Datos.Lote()
             If BE.Numero_Documento = 0 Then BE.Numero_Documento = Kardex_BL.Id(l.Escalar("SELECT COALESCE(MAX(numero_documento), 0) + 1 FROM requerimiento_kardex " &
@@ -53,10 +53,10 @@ Public Class Requerimiento_Kardex_BL
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "CREACION")
             BE.IdRequerimiento = l.Insertar("INSERT INTO requerimiento_kardex (idalmacen, idproveedor, idpersona_cliente, idtipo_transferencia, fecha_requerimiento, codigo_documento, " &
                 "numero_serie, numero_documento, idpersona, nombre_solicitante, centro_costo, area_trabajo, fecha_entrega, obs, tipo_persona, idproyecto, idlocal_origen, idlocal_destino, " &
-                "idalmacen_origen, idalmacen_destino, idinterface, idtipo_reposicion, flag_transferencia, codigo_estado, idauditoria) VALUES (@IdAlmacen, @IdProveedor, @IdPersona_cliente, " &
+                "idalmacen_origen, idalmacen_destino, idinterface, idtipo_reposicion, flag_transferencia, flag_aprobado, codigo_estado, idauditoria) VALUES (@IdAlmacen, @IdProveedor, @IdPersona_cliente, " &
                 "@IdTipo_Transferencia, @Fecha_Requerimiento, @Codigo_Documento, @Numero_Serie, @Numero_Documento, @IdPersona, @Nombre_Solicitante, @Centro_Costo, @Area_Trabajo, " &
                 "@Fecha_Entrega, @Obs, @Tipo_Persona, @IdProyecto, @Idlocal_origen, @Idlocal_destino, @IdAlmacen_origen, @IdAlmacen_destino, @Idinterface, @Idtipo_reposicion, @trf, " &
-                "COALESCE(NULLIF(@Codigo_Estado, ''), '03'), @IdAuditoria)", Datos.DeBE(BE, "@trf", If(Transferencia, "S", "N")))
+                "COALESCE(NULLIF(@Flag_Aprobado, ''), 'N'), COALESCE(NULLIF(@Codigo_Estado, ''), '03'), @IdAuditoria)", Datos.DeBE(BE, "@trf", If(Transferencia, "S", "N")))
             Lineas(l, BE)
             ' its document's series moves on to the number used
             Documento_Serie_BL.Avanzar(l, BE.Codigo_Documento, BE.Numero_Serie, BE.Numero_Documento)

@@ -591,6 +591,26 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
+    ''' <summary>Mov. Internos (199) under piscos (credential 640), whose personaliza shows the lines' cajas, botellas, codigo_caja and codigo_botella:
+    ''' Nuevo, and a saved transfer's exit (one line), open with their lines and no Error (issue 205).</summary>
+    <Fact>
+    Public Sub MovInternosBajoPiscosCargaSusLineas()
+        Dim credencial = General.CredencialSistema, antes = Errores(), parte = Transferencia(1)
+        Try
+            General.CredencialSistema = General.eCredencial.piscos
+            For Each caso In {(0, 0), (parte, 1)}
+                Using pantalla As New ParteEditMovInternos With {.IdRegistro = caso.Item1, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 1}
+                    pantalla.Show()
+                    Assert.Empty(Errores().Except(antes))
+                    Assert.Equal(caso.Item2, CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Count)
+                End Using
+            Next
+        Finally
+            General.CredencialSistema = credencial
+            Kardex_BL.eliminar(Ejecutar("SELECT idkardex FROM kardex WHERE idkardex_referencia = @k", "@k", parte)) : Kardex_BL.eliminar(parte)
+        End Try
+    End Sub
+
     ''' <summary>A transfer of the quantity of 6000100002 from ALMACEN PRINCIPAL to CD TELAS, saved as ParteEdit saves it: its exit's id.</summary>
     Private Shared Function Transferencia(cantidad As Decimal) As Integer
         Return Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = 510, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D,

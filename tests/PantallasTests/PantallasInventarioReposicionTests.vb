@@ -95,7 +95,7 @@ Public Class PantallasInventarioReposicionTests
     End Sub
 
     ''' <summary>Requerimientos de Telas - Suministros > Nuevo: the CD is offered as the origin, and a supplies requirement of two lines to the store saves;
-    ''' reopened it is still a transfer and saves again; its list names the store it goes to, and only the user who created it approves it.</summary>
+    ''' reopened it is still a transfer and saves again; its list names the store it goes to, and it stays approved, as Nuevo saved it (issue 205).</summary>
     <Fact>
     Public Sub RequerimientoDeSuministrosDesdeElCDSeGraba()
         Dim glosa = "AVIOS " & Now.Ticks
@@ -129,7 +129,7 @@ Public Class PantallasInventarioReposicionTests
                         End Using
                     End Sub)
         Assert.Equal(2, CInt(Ejecutar("SELECT idalmacen_destino FROM requerimiento_kardex WHERE obs = @g", "@g", glosa)))
-        ' Aprobar [F7] in its list: another user is refused, the user who created it approves it.
+        ' Aprobar [F7] in its list: another user is refused; the requirement was saved approved.
         Dim Aprobado = Function() CStr(Ejecutar("SELECT COALESCE(flag_aprobado, 'N') FROM requerimiento_kardex WHERE obs = @g", "@g", glosa))
         Dim usuario = System.Configuration.ConfigurationManager.AppSettings("usuario_id"), destino = ""
         Dim Aprobar = Sub(quien As String)
@@ -149,8 +149,6 @@ Public Class PantallasInventarioReposicionTests
         Try
             Aprobar("VENTAS")
             Assert.Equal("TIENDA PRINCIPAL", destino)
-            Assert.Equal("N", Aprobado())
-            Aprobar(usuario)
             Assert.Equal("S", Aprobado())
         Finally
             System.Configuration.ConfigurationManager.AppSettings.Set("usuario_id", usuario)
