@@ -100,6 +100,7 @@ namespace DevExpress.XtraNavBar
     {
         readonly FlowLayoutPanel list = new FlowLayoutPanel { Dock = DockStyle.Fill, FlowDirection = FlowDirection.TopDown, WrapContents = false, AutoScroll = true };
         bool initializing;
+        Control clicking;   // the link label whose click is running
 
         public NavBarControl() { Groups = new NavGroupCollection(this); Controls.Add(list); list.Resize += (s, e) => Rebuild(); }
 
@@ -118,7 +119,7 @@ namespace DevExpress.XtraNavBar
             var old = new Control[list.Controls.Count];
             list.Controls.CopyTo(old, 0);
             list.Controls.Clear();
-            BeginInvoke((Action)(() => { foreach (var c in old) c.Dispose(); }));   // after the click of a link label that may still be running
+            foreach (var c in old) if (c != clicking) c.Dispose();
             int w = Math.Max(40, list.ClientSize.Width - 4);
             foreach (var g in Groups)
             {
@@ -134,8 +135,13 @@ namespace DevExpress.XtraNavBar
                     ll.Click += (s, e) =>
                     {
                         var link = (NavBarItemLink)((Control)s).Tag;
-                        link.PerformClick();
-                        LinkClicked?.Invoke(this, new NavBarLinkEventArgs(link));
+                        clicking = (Control)s;
+                        try { link.PerformClick(); LinkClicked?.Invoke(this, new NavBarLinkEventArgs(link)); }
+                        finally
+                        {
+                            clicking = null;   // removed by a rebuild during its click: disposed once its own mouse-up is done
+                            if (((Control)s).Parent == null) BeginInvoke((Action)((Control)s).Dispose);
+                        }
                     };
                     list.Controls.Add(ll);
                 }
