@@ -98,7 +98,7 @@ Public Class ValesConsumo_BL
     ''' <summary>The customer's automatic vouchers (won on sales) redeemable today: issued by now, active, not applied, not expired.
     ''' Cliente is the customer's idpersona or identity number (the quick-sale screens pass either).</summary>
     Public Function traerPendientesAutomaticos(ByVal Cliente As Object) As DataTable
-        Return Datos.Tabla(Columnas & " LEFT JOIN persona p ON p.idpersona = v.idpersona WHERE (CAST(v.idpersona AS varchar(20)) = @c OR p.numero_identidad = @c) " &
+        Return Datos.Tabla(Columnas & " WHERE (CAST(v.idpersona AS varchar(20)) = @c OR p.numero_identidad = @c) " &
                            "AND v.codigo_estado = '01' AND v.flag_aplicado = 'N' AND v.flag_automatico = 'S' AND (v.fecha_emision IS NULL OR v.fecha_emision <= @ahora) " &
                            "AND (v.fecha_caducidad IS NULL OR v.fecha_caducidad >= @hoy) ORDER BY v.fecha_caducidad, v.idvale",
                            "@c", CStr(If(Cliente, "")).Trim(), "@ahora", Now, "@hoy", Today)
