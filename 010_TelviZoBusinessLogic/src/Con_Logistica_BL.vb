@@ -8,10 +8,11 @@ Public Class Con_Logistica_BL
     Public Shared Function Listar_Almacen_Saldo(ByVal Filtro As Object, ByVal TipoBusqueda As Object, ByVal IdAlmacen As Object, ByVal Codigo_Categoria As Object, ByVal Codigo_Linea As Object,
                                                 ByVal Codigo_Marca As Object, ByVal Flag_Stock_Cero As Object) As DataTable
         Codigo_Linea = ConsultasStock_BL.Texto(Codigo_Linea) : Codigo_Marca = ConsultasStock_BL.Texto(Codigo_Marca)
+        ' the product's stock in the warehouse (0: all): of every movement, and up to a date
+        Dim stock = "(SELECT " & Compra_Orden_BL.Stock & " WHERE d.codigo_producto = pr.codigo_producto AND k.codigo_estado <> '05' AND (@a = 0 OR k.idalmacen = @a)"
         Dim sql = "SELECT * FROM (SELECT pr.codigo_producto, pr.producto, pr.categoria, pr.linea, pr.sublinea, pr.marca, pr.codigo_unimed AS unidad_medida, pr.codigo_unimed, CAST(0 AS boolean) AS ok, " &
             "@a AS idalmacen, (SELECT al.almacen FROM almacen al WHERE al.idalmacen = @a) AS almacen, (SELECT MIN(c.codigo_compra) FROM producto_compra c WHERE c.codigo_producto = pr.codigo_producto) AS codigo_compra, " &
-            "(SELECT " & Compra_Orden_BL.Stock & " WHERE d.codigo_producto = pr.codigo_producto AND k.codigo_estado <> '05' AND (@a = 0 OR k.idalmacen = @a)) AS saldo, " &
-            "(SELECT " & Compra_Orden_BL.Stock & " WHERE d.codigo_producto = pr.codigo_producto AND k.codigo_estado <> '05' AND (@a = 0 OR k.idalmacen = @a) AND k.fecha < @h) AS stock_fecha, " &
+            stock & ") AS saldo, " & stock & " AND k.fecha < @h) AS stock_fecha, " &
             "(SELECT CAST(CURRENT_DATE - CAST(MAX(k.fecha) AS date) AS int) FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex WHERE d.codigo_producto = pr.codigo_producto " &
             "AND k.tipo_movimiento = 'E' AND k.codigo_estado <> '05' AND (@a = 0 OR k.idalmacen = @a)) AS estancia, " &
             "(SELECT SUM(d.cantidad - d.cantidad_atendida) FROM requerimiento_kardex_detalle d JOIN requerimiento_kardex r ON r.idrequerimiento = d.idrequerimiento " &

@@ -16,6 +16,10 @@ Public Class Cuenta_Banco_POS_BL
                                                         "@id", CStr(If(Id, ""))), New Cuenta_Banco_POS_BE)
     End Function
 
+    ''' <summary>What a register holds, in cuenta_banco_pos and in its cash account (cuenta_banco).</summary>
+    Private Const Registro As String = "codigo_banco, cuenta_banco, descripcion, serie_impresora, serie_documento, numero_actual, nombre_pc_caja, puerto_impresion, " &
+        "flag_touch_panel, idempresa, idsucursal, codigo_estado, idauditoria"
+
     ''' <summary>A new register (the screen has no key fields): the bank of the setting codigo_banco and the next account number of that bank; the register is
     ''' also the point-of-sale cash account (cuenta_banco, flag_pos 'S', as the seeded 01/0001) that the closings (436, 435) list.</summary>
     Public Shared Function Nuevo(ByVal BE As Cuenta_Banco_POS_BE) As Boolean
@@ -28,14 +32,11 @@ Public Class Cuenta_Banco_POS_BL
             BE.Cuenta_Banco = (ultimo + 1).ToString("0000")
         End If
         BE.Idauditoria = Datos.Auditar(0, "CREACION")
-        Return Datos.Ejecutar("INSERT INTO cuenta_banco_pos (codigo_banco, cuenta_banco, descripcion, serie_impresora, serie_documento, numero_actual, nombre_pc_caja, puerto_impresion, " &
-                              "flag_touch_panel, idempresa, idsucursal, codigo_estado, idauditoria) VALUES (@Codigo_Banco, @Cuenta_Banco, @Descripcion, @Serie_Impresora, @Serie_Documento, " &
+        Return Datos.Ejecutar("INSERT INTO cuenta_banco_pos (" & Registro & ") VALUES (@Codigo_Banco, @Cuenta_Banco, @Descripcion, @Serie_Impresora, @Serie_Documento, " &
                               "@Numero_Actual, @Nombre_PC_Caja, @Puerto_Impresion, COALESCE(@Flag_Touch_Panel, 'N'), @e, @s, COALESCE(@Codigo_Estado, '01'), @Idauditoria)",
                               Datos.DeBE(BE, "@e", Datos.IdEmpresa(), "@s", Datos.IdSucursal())) > 0 AndAlso
-            Datos.Ejecutar("INSERT INTO cuenta_banco (codigo_banco, cuenta_banco, descripcion, flag_recibo, flag_pos, serie_impresora, serie_documento, numero_actual, nombre_pc_caja, " &
-                           "puerto_impresion, flag_touch_panel, idempresa, idsucursal, codigo_estado, idauditoria) VALUES (@Codigo_Banco, @Cuenta_Banco, @Descripcion, 'S', 'S', @Serie_Impresora, " &
-                           "@Serie_Documento, @Numero_Actual, @Nombre_PC_Caja, @Puerto_Impresion, COALESCE(@Flag_Touch_Panel, 'N'), @e, @s, COALESCE(@Codigo_Estado, '01'), @Idauditoria)",
-                           Datos.DeBE(BE, "@e", Datos.IdEmpresa(), "@s", Datos.IdSucursal())) > 0
+            Datos.Ejecutar("INSERT INTO cuenta_banco (" & Registro & ", flag_recibo, flag_pos) SELECT " & Registro & ", 'S', 'S' FROM cuenta_banco_pos WHERE codigo_banco = @b AND cuenta_banco = @c",
+                           "@b", BE.Codigo_Banco, "@c", BE.Cuenta_Banco) > 0
     End Function
 
     Public Shared Function Actualiza(ByVal BE As Cuenta_Banco_POS_BE) As Boolean

@@ -213,9 +213,8 @@ Public Class Documento_Transaccion_BL
             ' Their dollar cost is the warehouse's dollar average (its entries'), as a consignment's and a transfer's lines take it, whatever the document's rate;
             ' a credit note's return the dollar cost its invoice's exit took the goods out at.
             Datos.Ejecutar("UPDATE detalle_kardex SET costo_movimientod = COALESCE(cantidad * (SELECT MAX(o.costo_movimientod / NULLIF(o.cantidad, 0)) FROM cabecera_documento r " &
-                           "JOIN detalle_kardex o ON o.idkardex = r.idkardex WHERE r.idtransaccion = @ref AND o.codigo_producto = detalle_kardex.codigo_producto), cantidad * (SELECT SUM(d.costo_movimientod) / " &
-                           "NULLIF(SUM(d.cantidad), 0) " & Kardex_BL.Movs & " AND k.tipo_movimiento = 'E' AND k.idalmacen = @a AND d.codigo_producto = detalle_kardex.codigo_producto AND d.costo_movimientod > 0), " &
-                           "costo_movimientod) WHERE idkardex = @k", "@k", BE.IdKardex, "@ref", BE.IdTransaccion_Origen, "@a", BE_Kardex.IdAlmacen)
+                           "JOIN detalle_kardex o ON o.idkardex = r.idkardex WHERE r.idtransaccion = @ref AND o.codigo_producto = detalle_kardex.codigo_producto), cantidad * (SELECT " &
+                           Kardex_BL.Promedio("d.costo_movimientod", "detalle_kardex.codigo_producto", "k.idalmacen = @a") & "), costo_movimientod) WHERE idkardex = @k", "@k", BE.IdKardex, "@ref", BE.IdTransaccion_Origen, "@a", BE_Kardex.IdAlmacen)
             ' A consignment's automatic return (idkardex_consignacion), saved before the sale without cost, comes back at the unit cost its consignment's lines
             ' (the sale's lines' idkardex) went out at, in soles and in dollars, as Liquidación de Consignaciones' return does.
             If BE_Kardex.Idkardex_consignacion > 0 Then

@@ -64,8 +64,13 @@ Public Class Kardex_BL
     ''' <summary>Weighted average cost of the product's entries in the warehouse (in soles, or in dollars for moneda 002).</summary>
     Friend Shared Function Costo(Codigo_Producto As Object, IdAlmacen As Object, Optional Moneda As Object = Nothing) As Decimal
         Dim col = If(CStr(If(Moneda, "")) = "002", "d.costo_movimientod", "d.costo_movimiento")
-        Return CDec(Val(If(Datos.Escalar("SELECT SUM(" & col & ") / NULLIF(SUM(d.cantidad), 0) " & Movs & " AND k.tipo_movimiento = 'E' " &
-                                       "AND d.codigo_producto = @p AND (@a = 0 OR k.idalmacen = @a) AND " & col & " > 0", "@p", CStr(If(Codigo_Producto, "")), "@a", Id(IdAlmacen)), 0)))
+        Return CDec(Val(If(Datos.Escalar("SELECT " & Promedio(col, "@p", "(@a = 0 OR k.idalmacen = @a)"), "@p", CStr(If(Codigo_Producto, "")), "@a", Id(IdAlmacen)), 0)))
+    End Function
+
+    ''' <summary>SQL after SELECT: the weighted average of the cost col (d.costo_movimiento, or d.costo_movimientod in dollars) of the entries with a cost
+    ''' of the product Producto in the warehouses Almacen (SQL over k), as Costo gives it.</summary>
+    Friend Shared Function Promedio(col As String, Producto As String, Almacen As String) As String
+        Return "SUM(" & col & ") / NULLIF(SUM(d.cantidad), 0) " & Movs & " AND k.tipo_movimiento = 'E' AND d.codigo_producto = " & Producto & " AND " & Almacen & " AND " & col & " > 0"
     End Function
 
     Public Shared Function Listar_Todos_Detalles(ByVal IdKardex As Object, ByVal IdAlmacen As Object) As DataTable

@@ -152,18 +152,7 @@ Public Class PantallasPuntoVentaTests
         Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_categoria, codigo_linea, precio, codigo_estado) VALUES (@c, 'PRODUCTO DE TEMPORADA', '01', 1, 1, 50, '01')", "@c", producto)
         Ejecutar("INSERT INTO producto_caracteristica (codigo_producto, idcaracteristica, iditem) SELECT @c, idcaracteristica, iditem FROM caracteristica_item WHERE iditem = @t", "@c", producto, "@t", temporada)
         Ejecutar("INSERT INTO almacen_saldo (idalmacen, codigo_producto, saldo) VALUES (1, @c, 5)", "@c", producto)
-        Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = "TEMPORADA PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01",
-            .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1), .PORC_DESCUENTO_MINIMO = 20}
-        Dim Parametros = BL.TraerParametros(0)
-        Dim p = Parametros.NewRow()
-        p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_TEMPORADAS") = "S"
-        Parametros.Rows.Add(p)
-        Dim Temporadas = BL.TraerParametrosCaracteristicas(0, 0)
-        Temporadas.Rows.Add(0, 1, temporada)
-        Dim Sucursales = BL.TraerSucursales(0)
-        Sucursales.Rows.Add(0, 1, 1)
-        Assert.True(BL.Nuevo(BE, Parametros, Temporadas, Sucursales, BL.TraerCategoriasLineas(0), BL.TraerDNI(0), BL.TraerConvenios(0), BL.TraerMarcas(0),
-                             BL.TraerProductos(0), BL.TraerProductosListaNegra(0), BL.TraerCombo(0), BL.TraerGrupo(0), BL.TraerCategoriasLineas2(0), BL.TraerProductos2(0), BL.TraerFormaPago(0)))
+        Dim BE = PromocionDeTemporada(BL, "TEMPORADA PRUEBA ", temporada, 20)
         Try
             Using principal As New Principal
                 principal.Show()
@@ -210,19 +199,7 @@ Public Class PantallasPuntoVentaTests
     <Fact>
     Public Sub Venta_rapida_EC_descuenta_la_promocion_de_temporada_a_los_jeans_de_verano()
         Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL
-        Dim verano = CInt(Ejecutar("SELECT i.iditem FROM caracteristica c JOIN caracteristica_item i ON i.idcaracteristica = c.idcaracteristica WHERE c.identificador = 'TEMPORADAS' AND i.item = 'VERANO'"))
-        Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = "VERANO PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01",
-            .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1), .PORC_DESCUENTO_MINIMO = 20}
-        Dim Parametros = BL.TraerParametros(0)
-        Dim p = Parametros.NewRow()
-        p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_TEMPORADAS") = "S"
-        Parametros.Rows.Add(p)
-        Dim Temporadas = BL.TraerParametrosCaracteristicas(0, 0)
-        Temporadas.Rows.Add(0, 1, verano)
-        Dim Sucursales = BL.TraerSucursales(0)
-        Sucursales.Rows.Add(0, 1, 1)
-        Assert.True(BL.Nuevo(BE, Parametros, Temporadas, Sucursales, BL.TraerCategoriasLineas(0), BL.TraerDNI(0), BL.TraerConvenios(0), BL.TraerMarcas(0),
-                             BL.TraerProductos(0), BL.TraerProductosListaNegra(0), BL.TraerCombo(0), BL.TraerGrupo(0), BL.TraerCategoriasLineas2(0), BL.TraerProductos2(0), BL.TraerFormaPago(0)))
+        Dim BE = PromocionDeTemporada(BL, "VERANO PRUEBA ", Verano(), 20)
         Try
             Using principal As New Principal
                 principal.Show()
@@ -246,19 +223,7 @@ Public Class PantallasPuntoVentaTests
     <Fact>
     Public Sub Venta_rapida_descuenta_la_promocion_de_temporada_solo_al_producto_de_esa_temporada()
         Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL
-        Dim verano = CInt(Ejecutar("SELECT i.iditem FROM caracteristica c JOIN caracteristica_item i ON i.idcaracteristica = c.idcaracteristica WHERE c.identificador = 'TEMPORADAS' AND i.item = 'VERANO'"))
-        Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = "VERANO 93 PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01",
-            .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1), .PORC_DESCUENTO_MINIMO = 15}
-        Dim Parametros = BL.TraerParametros(0)
-        Dim p = Parametros.NewRow()
-        p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_TEMPORADAS") = "S"
-        Parametros.Rows.Add(p)
-        Dim Temporadas = BL.TraerParametrosCaracteristicas(0, 0)
-        Temporadas.Rows.Add(0, 1, verano)
-        Dim Sucursales = BL.TraerSucursales(0)
-        Sucursales.Rows.Add(0, 1, 1)
-        Assert.True(BL.Nuevo(BE, Parametros, Temporadas, Sucursales, BL.TraerCategoriasLineas(0), BL.TraerDNI(0), BL.TraerConvenios(0), BL.TraerMarcas(0),
-                             BL.TraerProductos(0), BL.TraerProductosListaNegra(0), BL.TraerCombo(0), BL.TraerGrupo(0), BL.TraerCategoriasLineas2(0), BL.TraerProductos2(0), BL.TraerFormaPago(0)))
+        Dim BE = PromocionDeTemporada(BL, "VERANO 93 PRUEBA ", Verano(), 15)
         Try
             Using principal As New Principal
                 principal.Show()
@@ -1095,5 +1060,27 @@ Public Class PantallasPuntoVentaTests
                                                    "MIN(codigo_banco_soles || '-' || cuenta_banco_soles || '-' || codigo_moneda_soles) FROM cierre_caja_deposito WHERE fecha_cierre IN (@d, @e) AND cuenta_banco = '0001'",
                                                    "@d", dia, "@e", dia.AddDays(1)))
     End Sub
+
+    ''' <summary>A promotion (Descuento, porcentaje %) of the season item temporada at branch 1, in force today and tomorrow, saved as Motor de Promociones saves it.</summary>
+    Private Shared Function PromocionDeTemporada(BL As TelviZo.BusinessLogic.MotorPromociones_BL, descripcion As String, temporada As Integer, porcentaje As Decimal) As TelviZo.BusinessEntities.MotorPromociones_BE
+        Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = descripcion & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01",
+            .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1), .PORC_DESCUENTO_MINIMO = porcentaje}
+        Dim Parametros = BL.TraerParametros(0)
+        Dim p = Parametros.NewRow()
+        p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_TEMPORADAS") = "S"
+        Parametros.Rows.Add(p)
+        Dim Temporadas = BL.TraerParametrosCaracteristicas(0, 0)
+        Temporadas.Rows.Add(0, 1, temporada)
+        Dim Sucursales = BL.TraerSucursales(0)
+        Sucursales.Rows.Add(0, 1, 1)
+        Assert.True(BL.Nuevo(BE, Parametros, Temporadas, Sucursales, BL.TraerCategoriasLineas(0), BL.TraerDNI(0), BL.TraerConvenios(0), BL.TraerMarcas(0),
+                             BL.TraerProductos(0), BL.TraerProductosListaNegra(0), BL.TraerCombo(0), BL.TraerGrupo(0), BL.TraerCategoriasLineas2(0), BL.TraerProductos2(0), BL.TraerFormaPago(0)))
+        Return BE
+    End Function
+
+    ''' <summary>The TEMPORADAS item VERANO, the season of the seeded jeans.</summary>
+    Private Shared Function Verano() As Integer
+        Return CInt(Ejecutar("SELECT i.iditem FROM caracteristica c JOIN caracteristica_item i ON i.idcaracteristica = c.idcaracteristica WHERE c.identificador = 'TEMPORADAS' AND i.item = 'VERANO'"))
+    End Function
 
 End Class
