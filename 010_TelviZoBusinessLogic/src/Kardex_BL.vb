@@ -580,11 +580,16 @@ Public Class Kardex_BL
 
     ''' <summary>Products with stock and no exit in the dates (obsolete), with their last movement.</summary>
     Public Shared Function Listar_Obsolescencia(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
-        Return Datos.Tabla("SELECT k.idalmacen, al.almacen, d.codigo_producto, p.producto, " & Stock & " AS stock, MAX(k.fecha) AS ultimo_movimiento FROM kardex k " &
+        Return Datos.Tabla("SELECT x.*, x.stock AS stock_actual, p.codigo_barras, p.codigo_padre, p.categoria, p.linea, p.sublinea, p.marca, p.temporada, p.origen, u.* FROM (" &
+            "SELECT k.idalmacen, al.almacen, d.codigo_producto, p.producto, " & Stock & " AS stock, MAX(k.fecha) AS ultimo_movimiento FROM kardex k " &
             "JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN almacen al ON al.idalmacen = k.idalmacen LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
             "WHERE k.codigo_estado <> '05' GROUP BY k.idalmacen, al.almacen, d.codigo_producto, p.producto HAVING " & Stock & " > 0 AND NOT EXISTS (SELECT 1 FROM kardex k2 " &
             "JOIN detalle_kardex d2 ON d2.idkardex = k2.idkardex WHERE k2.idalmacen = k.idalmacen AND d2.codigo_producto = d.codigo_producto AND k2.tipo_movimiento = 'S' " &
-            "AND k2.codigo_estado <> '05' AND k2.fecha >= @d AND k2.fecha < @h) ORDER BY al.almacen, p.producto",
+            "AND k2.codigo_estado <> '05' AND k2.fecha >= @d AND k2.fecha < @h)) x LEFT JOIN producto p ON p.codigo_producto = x.codigo_producto " &
+            "LEFT JOIN LATERAL (SELECT k.fecha, k.idempresa, k.codigo_documento, dc.documento, CAST(k.numero_serie AS varchar(10)) || '-' || CAST(k.numero_documento AS varchar(20)) AS nro_documento, " &
+            "k.idmovimiento, m.movimiento_almacen, d.cantidad FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex LEFT JOIN documento dc ON dc.codigo_documento = k.codigo_documento " &
+            "LEFT JOIN almacen_movimiento m ON m.idmovimiento = k.idmovimiento WHERE k.idalmacen = x.idalmacen AND d.codigo_producto = x.codigo_producto AND k.codigo_estado <> '05' " &
+            "ORDER BY k.fecha DESC, k.idkardex DESC LIMIT 1) u ON TRUE ORDER BY x.almacen, x.producto",
             "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
     End Function
 

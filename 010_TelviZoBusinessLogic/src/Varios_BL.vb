@@ -109,7 +109,7 @@ Public Class Varios_BL
 
     ''' <summary>The Top biggest tables of the database: rows and sizes (name, cantidadRegistros, total/data/index in kb, mb, gb).</summary>
     Public Shared Function rankingTablas(ByVal Top As Integer) As DataTable
-        Return Datos.Tabla("SELECT c.relname AS name, CAST(c.reltuples AS bigint) AS cantidadRegistros, pg_total_relation_size(c.oid) / 1024 AS total_kb, " &
+        Return Datos.Tabla("SELECT c.relname AS name, CAST(array_to_string(xpath('/row/c/text()', query_to_xml('SELECT COUNT(*) AS c FROM ' || quote_ident(n.nspname) || '.' || quote_ident(c.relname), FALSE, TRUE, '')), '') AS bigint) AS cantidadRegistros, pg_total_relation_size(c.oid) / 1024 AS total_kb, " &
             "pg_total_relation_size(c.oid) / 1048576.0 AS total_mb, pg_total_relation_size(c.oid) / 1073741824.0 AS total_gb, pg_relation_size(c.oid) / 1024 AS data_kb, " &
             "pg_relation_size(c.oid) / 1048576.0 AS data_mb, pg_indexes_size(c.oid) / 1024 AS index_kb, pg_indexes_size(c.oid) / 1048576.0 AS index_mb " &
             "FROM pg_class c INNER JOIN pg_namespace n ON n.oid = c.relnamespace WHERE c.relkind = 'r' AND n.nspname = current_schema() " &

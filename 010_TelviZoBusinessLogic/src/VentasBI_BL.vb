@@ -114,12 +114,11 @@ Public Class VentasBI_BL
             "EXTRACT(WEEK FROM v.fecha_documento) ORDER BY v.sucursal, v.producto", "@d", d, "@h", h, "@d1", d.AddYears(-1), "@h1", h.AddYears(-1))
     End Function
 
-    ''' <summary>Net sales per branch and category between the dates against the month's targets (ventas_meta).</summary>
+    ''' <summary>Net sales per branch between the dates against its targets there (meta: the quotas of the branch's stores by date, reposicion_local_cuota).</summary>
     Public Shared Function DBVentasMetas(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
-        Dim d = ConsultasVentasCaja_BL.Dia(Desde)
-        Return Datos.Tabla("SELECT v.sucursal, v.categoria AS subcategoria, v.linea AS material, SUM(v.importe_subtotal) AS subtotal, COALESCE(MAX(m.meta), 0) AS meta FROM (" & Lineas & ") v " &
-                           "LEFT JOIN ventas_meta m ON m.idsucursal = v.idsucursal AND m.idcategoria = COALESCE(v.idcategoria, 0) AND m.anio = @anio AND m.mes = @mes " &
-                           "GROUP BY v.sucursal, v.categoria, v.linea ORDER BY v.sucursal, v.categoria", "@d", d, "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1), "@anio", d.Year, "@mes", d.Month)
+        Return Datos.Tabla("SELECT v.sucursal, SUM(v.importe_subtotal) AS subtotal, COALESCE(MAX(m.meta), 0) AS meta FROM (" & Lineas & ") v LEFT JOIN (SELECT r.idsucursal, SUM(q.importe) AS meta " &
+                           "FROM reposicion_local_cuota q JOIN reposicion_local r ON r.idlocal = q.idlocal WHERE q.fecha >= @d AND q.fecha < @h GROUP BY r.idsucursal) m ON m.idsucursal = v.idsucursal " &
+                           "GROUP BY v.idsucursal, v.sucursal ORDER BY v.sucursal", "@d", ConsultasVentasCaja_BL.Dia(Desde), "@h", ConsultasVentasCaja_BL.Dia(Hasta).AddDays(1))
     End Function
 
     ''' <summary>The company's products sold with their lowest and highest unit cost (MINSOLES, MAXSOLES).</summary>

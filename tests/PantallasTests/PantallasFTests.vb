@@ -247,4 +247,16 @@ Public Class PantallasFTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ObsolescenciaMuestraElStockYLosDatosDeCadaProducto()
+        Using pantalla As New Obsolescencia
+            pantalla.Show()
+            Terminado(Ctl(pantalla, "hiloDatos"))
+            Dim fila = Tabla(pantalla, "gcPrincipal").Rows(0)
+            Dim stock = New TelviZo.BusinessLogic.Kardex_BL().StockActual("R", fila("IDALMACEN")).Select("codigo_producto = '" & CStr(fila("CODIGO_PRODUCTO")) & "'")(0)("stock")
+            Assert.Equal(CDec(stock), CDec(fila("STOCK_ACTUAL")))
+            Assert.Equal(Ejecutar("SELECT categoria FROM producto WHERE codigo_producto = @c", "@c", fila("CODIGO_PRODUCTO")), fila("CATEGORIA"))
+        End Using
+    End Sub
+
 End Class
