@@ -63,7 +63,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.registro_documentos_detalle (
     PRIMARY KEY (idarchivo, idsecuencia));
 
 INSERT INTO mb_demo.puerto (idpuerto, concepto, abreviado) VALUES (1, 'CALLAO', 'CLL') ON CONFLICT DO NOTHING;
-INSERT INTO mb_demo.tipo_embarque (idtipo_embarque, concepto, abreviado) VALUES (1, 'MARITIMO', 'MAR'), (2, 'AEREO', 'AER') ON CONFLICT DO NOTHING;
+INSERT INTO mb_demo.tipo_embarque (idtipo_embarque, concepto, abreviado) VALUES (1, 'AEREO', 'AER'), (2, 'MARITIMO', 'MAR') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.importaciones_concepto (idimportacion_concepto, concepto, abreviado) VALUES
     (1, 'FLETE', 'FLETE'), (2, 'SEGURO', 'SEGURO'), (3, 'AD VALOREM', 'ADV'), (4, 'AGENTE DE ADUANAS', 'AGENTE') ON CONFLICT DO NOTHING;
 INSERT INTO mb_demo.criterios_exterior (idcriterio, criterio, observacion_default) VALUES (1, 'EMBALAJE', 'EMBALAJE DE EXPORTACION') ON CONFLICT DO NOTHING;

@@ -635,4 +635,22 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
+    ''' <summary>Acuerdos (128), Nuevo [F1]: its product picker, "JEAN CLASICO" by description, two products ticked, Aceptar: both are handed to the agreement.</summary>
+    <Fact>
+    Public Sub AcuerdoRecibeLosDosProductosMarcadosEnSuBuscador()
+        Using picker As New TranAcuerdoProveedorProducto
+            picker.Show()
+            Ctl(picker, "rgFiltro").SelectedIndex = 1
+            Ctl(picker, "txtFlitro").EditValue = "JEAN CLASICO"
+            picker.Actualizar()
+            Terminado(Ctl(picker, "BackgroundWorker1"))
+            Dim vista = Ctl(picker, "GridView1"), celdas = CType(Ctl(picker, "GridControl2"), Control).Controls.OfType(Of DataGridView)().Single()
+            For Each fila In Enumerable.Range(0, vista.RowCount).Where(Function(i) {"1000100001", "1000100002"}.Contains(CStr(vista.GetRowCellValue(i, "codigo_producto"))))
+                Marcar(celdas.Rows(fila).Cells(vista.VisibleColumns.IndexOf(vista.Columns("ok"))))
+            Next
+            picker.Grabar()
+            Assert.Equal({"1000100001", "1000100002"}, picker.Filas.Select(Function(r) CStr(r("codigo_producto"))).OrderBy(Function(c) c))
+        End Using
+    End Sub
+
 End Class
