@@ -191,6 +191,7 @@ Partial Public Class VentaRapidaRetail
         entidad.TemporadaIdItem = IIf(IsDBNull(detalle("TemporadaIdItem")), 0, detalle("TemporadaIdItem"))
         entidad.IdCaracteristica = entidad.TemporadaIdItem
         entidad.TipoCompraIdItem = IIf(IsDBNull(detalle("TipoCompraIdItem")), 0, detalle("TipoCompraIdItem"))
+        entidad.IdTipoCompra = entidad.TipoCompraIdItem
         entidad.Idlinea = IIf(IsDBNull(detalle("idlinea")), 0, detalle("idlinea"))
         entidad.Codigo_padre = IIf(IsDBNull(detalle("codigo_padre")), String.Empty, detalle("codigo_padre"))
         entidad.Codigo_marca = IIf(IsDBNull(detalle("codigo_marca")), 0, detalle("codigo_marca"))

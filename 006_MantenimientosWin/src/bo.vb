@@ -8,7 +8,7 @@ Public Class bo
     Public Property oq As ParametrosDescuento
 
     Public Function Buscara(ByVal c As MotorPromociones_BE.CaracteristicasBE) As Boolean
-        Return c.ID = oq.TemporadaIdItem
+        Return c.IDCARACTERISTICA = oq.TemporadaIdItem
     End Function
 
     Public Function Buscara(ByVal cl As MotorPromocionesCategoriasLineas_BE) As Boolean

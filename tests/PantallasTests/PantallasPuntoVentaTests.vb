@@ -241,6 +241,33 @@ Public Class PantallasPuntoVentaTests
         End Try
     End Sub
 
+    ''' <summary>A "Compre M pague N" promotion (3x2) of the season VERANO in Venta Rápida (93): three units of the VERANO jean offer the 3x2 and,
+    ''' picked, cost two (the promotion's seasons were compared by their parameter row's id, not by their item, so no 3x2 was offered).</summary>
+    <Fact>
+    Public Sub Venta_rapida_aplica_el_3x2_de_la_temporada_del_producto()
+        Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL, Tipos As New TelviZo.BusinessLogic.TipoPromocion_BL
+        Dim Tipo As New TelviZo.BusinessEntities.TipoPromocion_BE With {.Tipo_Promocion = "Compre M pague N", .Glosa = "3X2 PRUEBA", .Flag_mxn = "S", .Cantidad_Compra = 3, .Cantidad_Pago = 2}
+        Assert.True(Tipos.nuevo(Tipo))
+        Dim BE = PromocionDeTemporada(BL, "3X2 VERANO PRUEBA ", Verano(), 0, Tipo.IdTipo_Promocion)
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+                For i = 1 To 3
+                    Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                Next
+                Dim promociones As DevExpress.XtraEditors.RadioGroup = Ctl(pantalla, "RadioGroupPromociones")
+                promociones.SelectedIndex = promociones.Properties.Items.Cast(Of DevExpress.XtraEditors.Controls.RadioGroupItem)().ToList().FindIndex(Function(x) x.Description = "3x2")
+                Dim lineas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Cast(Of DataRow)()
+                Assert.Equal(3D, lineas.Sum(Function(l) CDec(l("cantidad"))))
+                Assert.Equal(2 * 89.9D, Math.Round(lineas.Sum(Function(l) CDec(l("importe_total"))), 2))
+            End Using
+        Finally
+            BL.Eliminar(BE.IDMOTOR)
+            Tipos.eliminar(Tipo.IdTipo_Promocion)
+        End Try
+    End Sub
+
     ''' <summary>A new loan of assets (Comodato > Nuevo) and the asset form: header fields with their captions above the grid, the bar on its dock.</summary>
     <Fact>
     Public Sub Comodato_y_activo_muestran_la_cabecera_y_su_barra()
@@ -1061,9 +1088,9 @@ Public Class PantallasPuntoVentaTests
                                                    "@d", dia, "@e", dia.AddDays(1)))
     End Sub
 
-    ''' <summary>A promotion (Descuento, porcentaje %) of the season item temporada at branch 1, in force today and tomorrow, saved as Motor de Promociones saves it.</summary>
-    Private Shared Function PromocionDeTemporada(BL As TelviZo.BusinessLogic.MotorPromociones_BL, descripcion As String, temporada As Integer, porcentaje As Decimal) As TelviZo.BusinessEntities.MotorPromociones_BE
-        Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = descripcion & Now.Ticks, .IDTIPO_PROMOCION = 1, .CODIGO_ESTADO = "01",
+    ''' <summary>A promotion (Descuento, or the type tipo, porcentaje %) of the season item temporada at branch 1, in force today and tomorrow, saved as Motor de Promociones saves it.</summary>
+    Private Shared Function PromocionDeTemporada(BL As TelviZo.BusinessLogic.MotorPromociones_BL, descripcion As String, temporada As Integer, porcentaje As Decimal, Optional tipo As Integer = 1) As TelviZo.BusinessEntities.MotorPromociones_BE
+        Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = descripcion & Now.Ticks, .IDTIPO_PROMOCION = tipo, .CODIGO_ESTADO = "01",
             .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1), .PORC_DESCUENTO_MINIMO = porcentaje}
         Dim Parametros = BL.TraerParametros(0)
         Dim p = Parametros.NewRow()
