@@ -14,7 +14,7 @@ CREATE TABLE IF NOT EXISTS mb_demo.persona (
     ciudad varchar(100), flag_mailing varchar(1) DEFAULT 'N', sexo varchar(1), flag_fecha_nac varchar(1) DEFAULT 'N', fecha_nac timestamp,
     codigo_ubigeo_ciudad int DEFAULT 0, codigo_ubigeo_distrito int DEFAULT 0, codigo_ubigeo_pais int DEFAULT 0, cumpleanio varchar(10), cumpleanio_dia varchar(2),
     cumpleanio_mes varchar(2), flag_frecuencia varchar(1) DEFAULT 'N', idcalificacion int DEFAULT 0, ubigeo varchar(10), fecha_creacion timestamp DEFAULT CURRENT_TIMESTAMP,
-    idzona int DEFAULT 0, idarea int DEFAULT 0, idmodulo int DEFAULT 0, idagencia int DEFAULT 0);
+    idzona int DEFAULT 0, idarea int DEFAULT 0, idmodulo int DEFAULT 0, idagencia int DEFAULT 0, observacion varchar(250));
 CREATE INDEX IF NOT EXISTS persona_numero_identidad ON mb_demo.persona (numero_identidad);
 
 CREATE TABLE IF NOT EXISTS mb_demo.persona_tipo (

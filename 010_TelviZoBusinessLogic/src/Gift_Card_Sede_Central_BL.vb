@@ -30,8 +30,9 @@ Public Class Gift_Card_Sede_Central_BL
         Using l As New Datos.Lote()
             If CInt(l.Escalar("SELECT COUNT(*) FROM gift_card WHERE gift_card = @g", "@g", BE.Gift_Card)) > 0 Then Return False
             BE.idAuditoria = l.Auditar(0, "CREACION")
-            l.Ejecutar("INSERT INTO gift_card (gift_card, idpersona, idsucursal, idvendedor, codigo_punto_emision, flag_corporativo, centro_costos, codigo_estado, idauditoria) " &
-                       "VALUES (@Gift_Card, @idpersona, @idsucursal, @idvendedor, @Codigo_Punto_Emision, 'S', @centro_costos, COALESCE(@Codigo_Estado, '01'), @idAuditoria)", Datos.DeBE(BE))
+            l.Ejecutar("INSERT INTO gift_card (gift_card, nombre, idpersona, idsucursal, idvendedor, codigo_punto_emision, flag_corporativo, centro_costos, codigo_estado, idauditoria) " &
+                       "VALUES (@Gift_Card, @nombre, @idpersona, @idsucursal, @idvendedor, @Codigo_Punto_Emision, 'S', @centro_costos, COALESCE(@Codigo_Estado, '01'), @idAuditoria)",
+                       Datos.DeBE(BE, "@nombre", If(BE.Detalles IsNot Nothing AndAlso BE.Detalles.Count > 0, BE.Detalles(0).Beneficiario, Nothing)))
             Dim detalles = BE.Detalles
             If detalles Is Nothing OrElse detalles.Count = 0 Then
                 detalles = New List(Of Gift_Card_Sede_Central_BE.DetalleBE) From {

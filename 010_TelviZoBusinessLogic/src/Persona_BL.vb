@@ -7,7 +7,7 @@ Public Class Persona_BL
         "idlead, tipo_identidad, numero_identidad, direccion_entrega, direccion, telefono, telefono2, movil, contacto, flag_extranjero, codigo_pais, referencia, " &
         "pagina_web, email1, email2, flag_multiple, flag_enviado, codigo_estado, idauditoria, nombre_comercial, codigo_forpag, idsucursal, centro_costo, " &
         "departamento, distrito, ciudad, flag_mailing, sexo, flag_fecha_nac, fecha_nac, codigo_ubigeo_ciudad, codigo_ubigeo_distrito, codigo_ubigeo_pais, " &
-        "cumpleanio, cumpleanio_dia, cumpleanio_mes, flag_frecuencia, idcalificacion, ubigeo, idzona, idarea, idmodulo, idagencia"
+        "cumpleanio, cumpleanio_dia, cumpleanio_mes, flag_frecuencia, idcalificacion, ubigeo, idzona, idarea, idmodulo, idagencia, observacion"
 
     Private Shared Function Parametros(ByVal Lista As String) As String
         Return String.Join(", ", Array.ConvertAll(Lista.Split(","c), Function(c) "@" & c.Trim()))
@@ -415,10 +415,11 @@ Public Class Persona_BL
 #Region "Leads and campaigns"
 
     Public Shared Function ListarRsCampania(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT a.idcampania AS IDCAMPANIA, a.campania AS CAMPANIA, a.idorder AS IDORDER, a.idecommerce AS IDECOMMERCE, a.ecommerce AS DESCRIPCION_ECOMMERCE, " &
-            "a.codigo_marca AS CODIGO_MARCA, a.marca AS MARCA, a.flag_cosecha AS FLAG_COSECHA, a.idmotor AS IDMOTOR, a.motor_promociones AS DESCRIPCION_MOTOR, " &
+        Return Datos.Tabla("SELECT a.idcampania AS IDCAMPANIA, a.campania AS CAMPANIA, a.idorder AS IDORDER, a.idecommerce AS IDECOMMERCE, ec.ecommerce AS DESCRIPCION_ECOMMERCE, " &
+            "a.codigo_marca AS CODIGO_MARCA, m.marca AS MARCA, a.flag_cosecha AS FLAG_COSECHA, a.idmotor AS IDMOTOR, a.motor_promociones AS DESCRIPCION_MOTOR, " &
             "a.descuento AS DESCUENTO, a.dias_vigencia AS DIAS_VIGENCIA, a.codigo_estado AS CODIGO_ESTADO, e.estado AS ESTADO, a.idauditoria AS IDAUDITORIA " &
-            "FROM rs_campania a LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY a.idcampania")
+            "FROM rs_campania a LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado LEFT JOIN ecommerce ec ON ec.idecommerce = a.idecommerce " &
+            "LEFT JOIN marca m ON m.codigo_marca = a.codigo_marca WHERE 1 = 1" & Datos.Filtro(Filtro) & " ORDER BY a.idcampania")
     End Function
 
     Public Function traerRsCampaniaPorID(ByVal Id As Integer) As Persona_BE.RsCampaniaBE

@@ -41,7 +41,7 @@ Public Class PromocionesCruzadas_BL
             "vigencia_inicio = @vigencia_inicio, vigencia_fin = @vigencia_fin, importe_minimo = @importe_minimo, flag_stock_max = @flag_stock_max, stock_max = @stock_max, " &
             "flag_entre_empresas = @entre, flag_genera_vale = @vale, importe_vale = @importe_vale, porc_vale = @porc_vale, cliente_opciones = @cliente_opciones, idmotivo_vale = @idmotivo_vale"
         Using l As New Datos.Lote()
-            Dim p As Object() = {"@entre", Bandera(BE.flag_entre_empresas), "@vale", Bandera(BE.flag_genera_vale)}
+            Dim p As Object() = {"@entre", Bandera(BE.flag_entre_empresas), "@vale", Bandera(BE.flag_genera_vale), "@condiciones", If(BE.condiciones, "")}
             If Nuevo Then
                 BE.idpromocion_cruzada = l.Insertar("INSERT INTO promocion_cruzada (idauditoria) VALUES (@aud)", "@aud", l.Auditar(0, "CREACION"))
             Else
@@ -67,11 +67,13 @@ Public Class PromocionesCruzadas_BL
         Return True
     End Function
 
-    ''' <summary>The promotions in force today at the branch whose stock there is not used up, with the branch's stock and consumption.</summary>
+    ''' <summary>The promotions in force today at the branch whose stock there is not used up, with the branch's stock and consumption,
+    ''' one row per category of the promotion (idcategoria), which the quick sale matches against its lines.</summary>
     Public Function PromocionesCruzadasVigentes(ByVal IdSucursal As Integer) As DataTable
-        Return Datos.Tabla(Columnas & ", s.idsucursal, s.stock_max AS stock_sucursal, s.consumo_actual FROM promocion_cruzada p JOIN promocion_cruzada_sucursal s " &
-                           "ON s.idpromocion_cruzada = p.idpromocion_cruzada AND s.idsucursal = @suc WHERE" & Vigente & " AND (p.flag_stock_max <> 'S' OR s.consumo_actual < s.stock_max) " &
-                           "ORDER BY p.idpromocion_cruzada", "@suc", IdSucursal, "@dia", Date.Today)
+        Return Datos.Tabla(Columnas & ", s.idsucursal, s.stock_max AS stock_sucursal, s.consumo_actual, c.idcategoria FROM promocion_cruzada p JOIN promocion_cruzada_sucursal s " &
+                           "ON s.idpromocion_cruzada = p.idpromocion_cruzada AND s.idsucursal = @suc JOIN promocion_cruzada_categoria c ON c.idpromocion_cruzada = p.idpromocion_cruzada " &
+                           "WHERE" & Vigente & " AND (p.flag_stock_max <> 'S' OR s.consumo_actual < s.stock_max) " &
+                           "ORDER BY p.idpromocion_cruzada, c.idcategoria", "@suc", IdSucursal, "@dia", Date.Today)
     End Function
 
     ''' <summary>The promotions in force that the customer already earned.</summary>

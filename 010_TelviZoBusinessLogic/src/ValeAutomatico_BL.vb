@@ -2,7 +2,7 @@
 ''' vouchers of importe_vale.</summary>
 Public Class ValeAutomatico_BL
 
-    Private Const Columnas As String = "SELECT v.idvaleauto, v.descripcion, v.abreviado, v.fecha_inicio, v.fecha_fin, v.importe_consumo, v.importe_vale, v.fecha_emision_vale, " &
+    Private Const Columnas As String = "SELECT v.idvaleauto, v.idvaleauto AS idpartida, v.descripcion, v.abreviado, v.fecha_inicio, v.fecha_fin, v.importe_consumo, v.importe_vale, v.fecha_emision_vale, " &
         "v.fecha_caducidad_vale, v.idmotivo, m.motivo, v.cant_min_siembra, v.importe_redencion, v.cant_min_redencion, v.codigo_estado, e.estado, v.idauditoria, v.restricciones FROM vale_automatico v " &
         "LEFT JOIN vales_motivo m ON m.idmotivo = v.idmotivo LEFT JOIN estado e ON e.codigo_estado = v.codigo_estado"
 

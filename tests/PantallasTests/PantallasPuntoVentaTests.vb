@@ -912,6 +912,46 @@ Public Class PantallasPuntoVentaTests
         Assert.NotEqual("6", CStr(Ejecutar("SELECT COALESCE(tipo_identidad_sunat, '') FROM cabecera_documento WHERE referencia = @r", "@r", referencia)))
     End Sub
 
+    ''' <summary>A sale of Venta Rápida (93) to a registered customer while a cross promotion of its line's category is in force (flag_promocion_cruzada
+    ''' True) is saved and earns the customer the promotion: the promotions in force came without idcategoria, which the sale matches its lines by,
+    ''' so it stopped ("Column 'idcategoria' does not belong to table") and nothing was saved.</summary>
+    <Fact>
+    Public Sub Venta_rapida_con_promocion_cruzada_vigente_se_graba()
+        Dim referencia = "PCR" & Now.Ticks.ToString
+        Dim BL As New TelviZo.BusinessLogic.PromocionesCruzadas_BL
+        Dim BE As New PromocionesCruzadas_BE With {.nom_promocion = "CRUZADA " & referencia, .titulo = "CRUZADA", .fecha_inicio = Today, .fecha_fin = Today.AddDays(1),
+            .vigencia_inicio = Today, .vigencia_fin = Today.AddDays(30), .importe_minimo = 1, .flag_stock_max = "S", .stock_max = 100,
+            .sucursales = New List(Of PromocionesCruzadas_BE.SucursalesBE) From {New PromocionesCruzadas_BE.SucursalesBE With {.idsucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))}},
+            .categorias = New List(Of PromocionesCruzadas_BE.CategoriasBE) From {New PromocionesCruzadas_BE.CategoriasBE With {.idcategoria = 1}}}
+        BL.nuevo(BE)
+        ConfigurationManager.AppSettings.Set("flag_promocion_cruzada", "True")
+        Try
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is MensajeSimple OrElse x.GetType().Name = "MessageBoxForm").ToList()
+                                           f.Close()
+                                       Next
+                                   End Sub
+                t.Start()
+                Using principal As New Principal
+                    principal.Show()
+                    Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+                    Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                    Ctl(pantalla, "btnCliente").Checked = True
+                    Ctl(pantalla, "busGeneral").Codigo = "15"
+                    GetType(VentaRapidaRetail).GetField("Codigo_Documento", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(pantalla, "068")
+                    Ctl(pantalla, "txtoc").EditValue = referencia
+                    pantalla.Grabar_Documento_Venta(False)
+                End Using
+            End Using
+        Finally
+            ConfigurationManager.AppSettings.Set("flag_promocion_cruzada", "False")
+            Ejecutar("UPDATE promocion_cruzada SET codigo_estado = '05' WHERE idpromocion_cruzada = @id", "@id", BE.idpromocion_cruzada)
+        End Try
+        Assert.Equal(BE.idpromocion_cruzada, CInt(Ejecutar("SELECT c.idpromocion_cruzada FROM promocion_cruzada_cliente c JOIN cabecera_documento d ON d.idtransaccion = c.idtransaccion " &
+                                                           "WHERE d.referencia = @r", "@r", referencia)))
+    End Sub
+
     ''' <summary>A currency exchange at the register (CambioDineroEdit new, as the closing and the menu open it): soles out, dollars in at the
     ''' rate of the settings.</summary>
     <Fact>
