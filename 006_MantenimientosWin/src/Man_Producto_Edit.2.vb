@@ -177,6 +177,7 @@ Partial Public Class Man_Producto_Edit
                 chInafecto.EditValue = BE.Flag_Inafecto
                 chdonacion.EditValue = BE.flag_donacion
                 chflag_bolsa.EditValue = BE.flag_icbper
+                Chgratuita.EditValue = BE.flag_gratuita
                 chPercepcion.EditValue = BE.Flag_Percepcion
                 chNoKardex.EditValue = BE.Flag_No_Kardex
 

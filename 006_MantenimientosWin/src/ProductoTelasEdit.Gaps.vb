@@ -36,6 +36,9 @@ Partial Public Class ProductoTelasEdit
 
             BE.Secuencia_Producto = Secuencia_Producto
             BE.Tipo_Producto = cboTipoProducto.EditValue
+            ' its technical sheet (producto_ficha_tecnica), which Ficha Técnica (276) lists
+            BE.FichaTecnica = New Producto_BE.FichaTecnicaBE With {.Ancho = txtAncho.EditValue, .Densidad = txtDensidad.EditValue, .Rendimiento = txtRendimiento.EditValue,
+                                                                  .Tubular_abierta = rbTipoTela.EditValue}
 
             'codigos registrados
             Dim loc_lista_codigos As New List(Of Producto_BE.HijosBE)

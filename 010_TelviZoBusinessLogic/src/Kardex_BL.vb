@@ -556,10 +556,17 @@ Public Class Kardex_BL
         Return Datos.Tabla(Detalle & " AND d.idkardex = @k" & Datos.Filtro(Filtro) & " ORDER BY d.secuencia", "@k", Id(IdKardex))
     End Function
 
-    ''' <summary>Samples (consignment exits) sent to a customer in the dates.</summary>
+    ''' <summary>Samples of a customer in the dates, one row per product: what went out to it (consignment exits) and came back (consignment
+    ''' entries, its returns), with the product's price, brand, season and stock in the warehouse.</summary>
     Public Shared Function Listar_Muestra(ByVal IdPersona As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal IdAlmacen As Object) As DataTable
-        Return Datos.Tabla(Cabecera & " AND a.flag_consignacion = 'S' AND a.tipo_movimiento = 'S' AND (@p = 0 OR a.idpersona = @p) AND (@a = 0 OR a.idalmacen = @a) " &
-                           "AND a.fecha >= @d AND a.fecha < @h ORDER BY a.fecha", "@p", Id(IdPersona), "@a", Id(IdAlmacen),
+        Return Datos.Tabla("SELECT d.codigo_producto AS ""CODIGO_PRODUCTO"", p.producto AS ""PRODUCTO"", p.precio AS ""PV_MAYORISTA"", (SELECT COALESCE(SUM(CASE WHEN sk.tipo_movimiento = 'S' " &
+                           "THEN -sd.cantidad ELSE sd.cantidad END), 0) FROM kardex sk JOIN detalle_kardex sd ON sd.idkardex = sk.idkardex WHERE sk.codigo_estado <> '05' " &
+                           "AND sd.codigo_producto = d.codigo_producto AND (@a = 0 OR sk.idalmacen = @a)) AS ""STOCK_MAYORISTA"", " &
+                           "SUM(CASE WHEN a.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END) AS ""CANTIDAD_INGRESO"", SUM(CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END) AS ""CANTIDAD_SALIDA"", " &
+                           "m.marca AS ""MARCA"", t.temporada AS ""TEMPORADA"" FROM kardex a JOIN detalle_kardex d ON d.idkardex = a.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
+                           "LEFT JOIN marca m ON m.codigo_marca = p.codigo_marca LEFT JOIN temporada t ON t.codigotemporada = p.codigotemporada " &
+                           "WHERE a.flag_consignacion = 'S' AND a.codigo_estado <> '05' AND (@p = 0 OR a.idpersona = @p) AND (@a = 0 OR a.idalmacen = @a) " &
+                           "AND a.fecha >= @d AND a.fecha < @h GROUP BY d.codigo_producto, p.producto, p.precio, m.marca, t.temporada ORDER BY p.producto", "@p", Id(IdPersona), "@a", Id(IdAlmacen),
                            "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
     End Function
 

@@ -142,15 +142,18 @@ Public Class Produccion_BL
         Return dt
     End Function
 
-    ''' <summary>Per finished product ("*" all): the production of each order against the materials consumed for it.</summary>
+    ''' <summary>Per finished product ("*" all): the orders that make it, one row per material consumed for the order (its code, codigo_producto,
+    ''' and name), beside the order's finished products and their production (the consumption is the order's, not one product line's).</summary>
     Public Shared Function Presupuestado_Ejecutado_Textil(ByVal CodigoProducto As String) As DataTable
-        Return Datos.Tabla("SELECT o.idot, o.idot AS ""OT"", d.codigo_producto, p.producto AS producto_terminado, d.produccion, o.codigo_estado, e.estado, k.idkardex, k.idalmacen, " &
-            "a.almacen, k.fecha AS fecha_real, o.fecha_inicio AS fecha_presu, dk.codigo_producto AS ""descripcionMP"", p.producto AS ""descripcionPT"", " &
+        Return Datos.Tabla("SELECT o.idot, o.idot AS ""OT"", COALESCE(dk.codigo_producto, '') AS codigo_producto, d.producto_terminado, d.produccion, o.codigo_estado, e.estado, k.idkardex, k.idalmacen, " &
+            "a.almacen, k.fecha AS fecha_real, o.fecha_inicio AS fecha_presu, mp.producto AS ""descripcionMP"", d.producto AS ""descripcionPT"", " &
             "CAST(0 AS numeric(18,4)) AS cantidad_presu, dk.cantidad AS cantidad_real, CAST(0 AS numeric(18,4)) AS costounit_presu, dk.costo_movimiento / NULLIF(dk.cantidad, 0) AS costounit_real, " &
             "CAST(0 AS numeric(18,4)) AS costo_presu, dk.costo_movimiento AS costo_real, -dk.costo_movimiento AS ""Diferencia"" " &
-            "FROM orden_produccion o JOIN orden_produccion_detalle d ON d.idot = o.idot LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
-            "LEFT JOIN kardex k ON k.idot = o.idot AND k.codigo_estado <> '05' LEFT JOIN detalle_kardex dk ON dk.idkardex = k.idkardex LEFT JOIN almacen a ON a.idalmacen = k.idalmacen " &
-            "LEFT JOIN estado e ON e.codigo_estado = o.codigo_estado WHERE @c = '*' OR d.codigo_producto = @c ORDER BY o.idot", "@c", If(CodigoProducto, "*"))
+            "FROM orden_produccion o JOIN (SELECT d.idot, string_agg(d.codigo_producto, ', ' ORDER BY d.codigo_producto) AS producto_terminado, " &
+            "string_agg(p.producto, ', ' ORDER BY d.codigo_producto) AS producto, SUM(d.produccion) AS produccion FROM orden_produccion_detalle d " &
+            "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto GROUP BY d.idot HAVING @c = '*' OR COUNT(CASE WHEN d.codigo_producto = @c THEN 1 END) > 0) d ON d.idot = o.idot " &
+            "LEFT JOIN kardex k ON k.idot = o.idot AND k.codigo_estado <> '05' LEFT JOIN detalle_kardex dk ON dk.idkardex = k.idkardex LEFT JOIN producto mp ON mp.codigo_producto = dk.codigo_producto " &
+            "LEFT JOIN almacen a ON a.idalmacen = k.idalmacen LEFT JOIN estado e ON e.codigo_estado = o.codigo_estado ORDER BY o.idot", "@c", If(CodigoProducto, "*"))
     End Function
 
 End Class

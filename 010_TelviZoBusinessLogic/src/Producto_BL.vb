@@ -255,12 +255,11 @@ Public Class Producto_BL
                   New Producto_BE.FichaTecnicaBE)
     End Function
 
-    ''' <summary>Fabrics (products with a technical sheet) of the season, whose code or name holds the filter.</summary>
+    ''' <summary>Fabrics (products with a technical sheet) of the season; Filtro is given SQL over the product (alias a, its category as idcategoria).</summary>
     Public Shared Function listaTelasConFichaTecnica(ByVal Filtro As Object, ByVal Temporada As Object) As DataTable
-        Return Datos.Tabla("SELECT p.codigo_producto, p.producto, p.unidad_medida, p.marca, t.temporada, pe.persona, f.* FROM producto_ficha_tecnica f " &
-                           "JOIN producto p ON p.codigo_producto = f.codigo_producto LEFT JOIN temporada t ON t.codigotemporada = f.codigotemporada " &
-                           "LEFT JOIN persona pe ON pe.idpersona = p.idpersona WHERE (UPPER(p.producto) LIKE @f OR p.codigo_producto LIKE @f) " &
-                           "AND (@t = 0 OR f.codigotemporada = @t) ORDER BY p.producto", "@f", "%" & CStr(If(Filtro, "")).ToUpper() & "%", "@t", CInt(Val(If(Temporada, 0))))
+        Return Datos.Tabla("SELECT a.codigo_producto, a.producto, a.unidad_medida, a.marca, t.temporada, pe.persona, f.* FROM producto_ficha_tecnica f " &
+                           "JOIN (SELECT p.*, p.codigo_categoria AS idcategoria FROM producto p) a ON a.codigo_producto = f.codigo_producto LEFT JOIN temporada t ON t.codigotemporada = f.codigotemporada " &
+                           "LEFT JOIN persona pe ON pe.idpersona = a.idpersona WHERE (@t = 0 OR f.codigotemporada = @t)" & Datos.Filtro(Filtro) & " ORDER BY a.producto", "@t", CInt(Val(If(Temporada, 0))))
     End Function
 
     Public Shared Function obtenerCuentaVentaPorCategoriaYLinea(ByVal Codigo_Categoria As Object, ByVal Codigo_Linea As Object) As String

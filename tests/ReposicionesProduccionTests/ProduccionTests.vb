@@ -56,4 +56,19 @@ Public Class ProduccionTests
         Assert.Single(BL.traerTodos(Today, Today).Select("IDOT = " & BE.IDOT))
     End Sub
 
+    ''' <summary>Presupuestado vs Ejecutado (Textil, 283) counts an order's consumption once, not once per product line (issue 215 item 2).</summary>
+    <Fact>
+    Public Sub Presupuestado_ejecutado_textil_cuenta_el_consumo_una_vez()
+        Dim BE As New Produccion_BE With {.FECHA_INICIO = Today, .FECHA_CIERRE = Today.AddDays(20), .GLOSA = "LOTE CONSUMO", .CODIGO_ESTADO = "01",
+            .DETALLES = New List(Of Produccion_BE.DetalleBE) From {New Produccion_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .PRODUCCION = 22},
+                                                                  New Produccion_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100002", .PRODUCCION = 18}}}
+        Assert.True(New Produccion_BL().nuevo(BE))
+        Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 6, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01", .IDOT = BE.IDOT,
+            .Detalles = New List(Of Kardex_BE.DetalleBE) From {New Kardex_BE.DetalleBE With {.Codigo_Producto = "2000100001", .Cantidad = 12, .Costo_Movimiento = 120},
+                                                               New Kardex_BE.DetalleBE With {.Codigo_Producto = "3000100001", .Cantidad = 5, .Costo_Movimiento = 50}}}, Nothing, Nothing, Nothing, Nothing)
+        Dim tabla = Produccion_BL.Presupuestado_Ejecutado_Textil("*")
+        Assert.Equal(170D, CDec(tabla.Compute("SUM(costo_real)", "idot = " & BE.IDOT)))
+        Assert.Equal(17D, CDec(tabla.Compute("SUM(cantidad_real)", "idot = " & BE.IDOT)))
+    End Sub
+
 End Class
