@@ -18,7 +18,7 @@ INSERT INTO mb_demo.ubigeo (codigo_ubigeo, codigo_ubigeo_real, ubigeo, codigo_pa
 ON CONFLICT DO NOTHING;
 
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES
-    (4, 'codigo_vendedor', 'vendedor', 'Vendedores', 'SELECT a.codigo_vendedor, a.vendedor, a.vendedor AS persona, a.documento_identidad AS numero_identidad, NULLIF(a.idpersona, 0) AS idpersona, (SELECT MIN(t.tipo) FROM persona_tipo t WHERE t.idpersona = a.idpersona) AS tipo_persona, a.abreviado, a.direccion, a.telefono FROM vendedor a WHERE a.codigo_estado = ''01'''),
+    (4, 'codigo_vendedor', 'vendedor', 'Vendedores', 'SELECT a.codigo_vendedor, a.vendedor, a.vendedor AS persona, a.documento_identidad AS numero_identidad, NULLIF(a.idpersona, 0) AS idpersona, 1 AS tipo_persona, a.abreviado, a.direccion, a.telefono FROM vendedor a WHERE a.codigo_estado = ''01'''),
     (5047, 'codigo_vendedor', 'vendedor', 'Vendedores', 'SELECT a.codigo_vendedor, a.vendedor, a.documento_identidad, a.idpersona, a.abreviado FROM vendedor a WHERE a.codigo_estado = ''01'''),
     (5036, 'idpersona', 'persona', 'Clientes', 'SELECT * FROM busqueda_persona a'),
     (5037, 'idpersona', 'persona', 'Proveedores', 'SELECT p.idpersona, p.persona, p.numero_identidad, p.tipo_identidad, p.direccion, p.telefono, p.email1, p.codigo_forpag, p.flag_pnatural, p.idcalificacion, t.tipo AS tipo_persona FROM persona p JOIN persona_tipo t ON t.idpersona = p.idpersona AND t.tipo = 2 WHERE p.codigo_estado = ''01'''),

@@ -73,9 +73,12 @@ Public Class Comodato_BL
                            Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_emision") & " ORDER BY a.fecha_emision DESC", "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
-    ''' <summary>What the route lent, per loan document and product (liquidation of the distribution order).</summary>
+    ''' <summary>The loan documents of the route, one row each with its date and state (liquidation of the distribution order).</summary>
     Public Shared Function liquidacionComodato(ByVal Iddistribucion As Object) As DataTable
-        Return Datos.Tabla(Ruta & " ORDER BY a.idcomodato, d.secuencia", "@id", CInt(Val(If(Iddistribucion, 0))))
+        Return Datos.Tabla("SELECT a.idcomodato, a.idcomodato AS iddocumento, doc.abreviado || '-' || CAST(a.serie AS varchar(5)) || '-' || CAST(a.numero_documento AS varchar(10)) AS documento, " &
+            "a.fecha_emision AS fecha_documento, p.persona, a.codigo_estado, e.estado, a.idauditoria FROM comodato a LEFT JOIN documento doc ON doc.codigo_documento = a.codigo_documento " &
+            "LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE a.iddistribucion = @id AND a.codigo_estado <> '05' ORDER BY a.idcomodato",
+            "@id", CInt(Val(If(Iddistribucion, 0))))
     End Function
 
     Public Shared Function liquidacionComodatoPrint(ByVal Iddistribucion As Integer) As DataTable

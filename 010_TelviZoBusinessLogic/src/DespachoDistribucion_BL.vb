@@ -5,10 +5,10 @@ Public Class DespachoDistribucion_BL
 
     ''' <summary>Units received from purchases and production (entries that are not returns).</summary>
     Public Function Llenar1(ByVal FechaIni As Date, ByVal FechaFin As Date) As Decimal
-        Return Suma("SUM(d.cantidad)", "k.tipo_movimiento = 'E' AND COALESCE(k.idkardex_referencia, 0) = 0 AND COALESCE(k.idkardex_origen, 0) = 0", FechaIni, FechaFin)
+        Return Suma("SUM(d.cantidad)", "k.tipo_movimiento = 'E' AND COALESCE(k.idkardex_referencia, 0) = 0 AND COALESCE(k.idkardex_origen, 0) = 0 AND NOT " & NotaCredito, FechaIni, FechaFin)
     End Function
 
-    ''' <summary>Units returned by customers (entries referring to an earlier exit).</summary>
+    ''' <summary>Units returned by customers (the entries of their credit notes).</summary>
     Public Function Llenar2(ByVal FechaIni As Date, ByVal FechaFin As Date) As Decimal
         Return Suma("SUM(d.cantidad)", Devolucion, FechaIni, FechaFin)
     End Function
@@ -73,7 +73,8 @@ Public Class DespachoDistribucion_BL
         Return Pedido("SUM(CASE WHEN p.fecha_vencimiento <= @fin THEN d.cantidad - d.cantidad_atendida ELSE 0 END)", FechaIni, FechaFin)
     End Function
 
-    Private Const Devolucion As String = "k.tipo_movimiento = 'E' AND COALESCE(k.idkardex_referencia, 0) <> 0 AND COALESCE(k.idkardex_origen, 0) = 0"
+    Private Const NotaCredito As String = "EXISTS (SELECT 1 FROM cabecera_documento c WHERE c.idtransaccion = k.idtransaccion AND c.flag_notacredito = 'S')"
+    Private Const Devolucion As String = "k.tipo_movimiento = 'E' AND " & NotaCredito
     Private Const Tiendas As String = "k.tipo_movimiento = 'S' AND COALESCE(k.idalmacen_destino, 0) <> 0"
     Private Const Rutas As String = "k.tipo_movimiento = 'S' AND k.iddistribucion <> 0"
 

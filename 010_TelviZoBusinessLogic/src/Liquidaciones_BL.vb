@@ -56,13 +56,15 @@ Public Class Liquidaciones_BL
     Public Function listarLiquidacionesDetalles(ByVal IdLiquidacion As Object) As DataTable
         Return Datos.Tabla("SELECT d.fecha AS ""FECHA"", d.sucursal AS ""SUCURSAL"", d.codigo_producto AS ""CODIGO_PRODUCTO"", COALESCE(pr.producto, d.descripcion) AS ""PRODUCTO"", " &
             "d.cantidad AS ""CANTIDAD"", d.valor_venta + d.dscto_total AS ""PVP"", d.dscto_total AS ""DESCUENTO"", ROUND(d.valor_venta / 1.18, 2) AS ""SUB_TOTAL"", " &
-            "d.valor_venta - ROUND(d.valor_venta / 1.18, 2) AS ""IGV"", d.valor_venta AS ""IMPORTE_TOTAL"", a.porc_acuerdo AS ""%_ACUERDO"", CAST(d.tipodoc AS varchar(5)) AS ""TIPO"" " &
+            "d.valor_venta - ROUND(d.valor_venta / 1.18, 2) AS ""IGV"", d.valor_venta AS ""IMPORTE_TOTAL"", a.porc_acuerdo AS ""%_ACUERDO"", CAST(d.tipodoc AS varchar(5)) AS ""TIPO"", " &
+            "d.ticket AS ""DOCUMENTO"", ROUND(d.valor_venta * a.porc_acuerdo / 100 / 1.18, 2) AS ""SUB_TOTAL_LIQUI"", " &
+            "ROUND(d.valor_venta * a.porc_acuerdo / 100, 2) - ROUND(d.valor_venta * a.porc_acuerdo / 100 / 1.18, 2) AS ""IGV_LIQUI"", ROUND(d.valor_venta * a.porc_acuerdo / 100, 2) AS ""TOTAL_LIQUI"" " &
             "FROM liquidacion_consignacion_detalle d JOIN liquidacion_consignacion a ON a.idliquidacion = d.idliquidacion LEFT JOIN producto pr ON pr.codigo_producto = d.codigo_producto " &
             "WHERE d.idliquidacion = @id ORDER BY d.secuencia", "@id", CInt(Val(If(IdLiquidacion, 0))))
     End Function
 
     ''' <summary>A new liquidation of the consignee for the period at the agreed share: its lines are the sales of the period (not annulled)
-    ''' made from the consignee's warehouses (configuracion_consignacion). Returns its id.</summary>
+    ''' made from the consignee's warehouses (configuracion_consignacion), a credit note's lines subtracting. Returns its id.</summary>
     Public Function nuevo(ByVal IdPersona As Object, ByVal FechaIni As Object, ByVal FechaFin As Object, ByVal PorcAcuerdo As Object, ByVal Descripcion As Object) As Integer
         Using l As New Datos.Lote()
             Dim numero = CInt(l.Escalar("SELECT COALESCE(MAX(numero), 0) + 1 FROM liquidacion_consignacion WHERE idempresa = @e", "@e", Datos.IdEmpresa()))
@@ -71,7 +73,8 @@ Public Class Liquidaciones_BL
                 "@fi", CDate(FechaIni).Date, "@ff", CDate(FechaFin).Date, "@porc", CDec(Val(If(PorcAcuerdo, 0))), "@aud", l.Auditar(0, "CREACION"))
             l.Ejecutar("INSERT INTO liquidacion_consignacion_detalle (idliquidacion, secuencia, fecha, idsucursal, codigo_producto, descripcion, cantidad, valor_venta, " &
                 "dscto_total, ticket, sucursal) SELECT @id, ROW_NUMBER() OVER (ORDER BY c.fecha_documento, d.idtransaccion, d.secuencia), c.fecha_documento, c.idsucursal, " &
-                "d.codigo_producto, d.producto, d.cantidad, d.importe_total, d.importe_descuento, CAST(c.numero_serie AS varchar(10)) || '-' || CAST(c.numero_documento AS varchar(20)), " &
+                "d.codigo_producto, d.producto, CASE WHEN c.flag_notacredito = 'S' THEN -ABS(d.cantidad) ELSE d.cantidad END, CASE WHEN c.flag_notacredito = 'S' THEN -ABS(d.importe_total) ELSE d.importe_total END, " &
+                "CASE WHEN c.flag_notacredito = 'S' THEN -ABS(d.importe_descuento) ELSE d.importe_descuento END, CAST(c.numero_serie AS varchar(10)) || '-' || CAST(c.numero_documento AS varchar(20)), " &
                 "CAST(c.idsucursal AS varchar(10)) FROM detalle_documento d JOIN cabecera_documento c ON c.idtransaccion = d.idtransaccion " &
                 "WHERE c.idalmacen IN (SELECT idalmacen FROM configuracion_consignacion WHERE idpersona = @p AND codigo_estado = '01') AND c.codigo_estado <> '05' " &
                 "AND CAST(c.fecha_documento AS date) BETWEEN CAST(@fi AS date) AND CAST(@ff AS date)",

@@ -296,7 +296,7 @@ Public Class Pedidos_BL
     End Function
 
     ''' <summary>Transfer of the order's goods on consignment, in one transaction: the exit BE (warehouse, person: the order's when 0),
-    ''' its entry BEInverso into the destination (when 0, the consignee's warehouse of configuracion_consignacion; none: no entry), and
+    ''' its entry BEInverso into the destination (when 0, the consignee's warehouse of configuracion_consignacion; none: no entry), the lines at the origin's average cost, and
     ''' the lines' quantities added to the order's cantidad_atendida (by Secuencia_Pedido). Returns the exit's idkardex.</summary>
     Public Shared Function TransferirConsignacion(ByVal IdPedido As Object, ByVal BE As Kardex_BE, ByVal BEInverso As Kardex_BE) As Integer
         Dim id = CInt(Val(If(IdPedido, 0)))
@@ -307,6 +307,10 @@ Public Class Pedidos_BL
             If BE.IdPersona = 0 Then BE.IdPersona = Kardex_BL.Id(p.Rows(0)("idpersona"))
             If BE.Idalmacen_destino = 0 Then BE.Idalmacen_destino = Kardex_BL.Id(l.Escalar("SELECT MIN(idalmacen) FROM configuracion_consignacion WHERE idpersona = @p AND codigo_estado = '01'", "@p", BE.IdPersona))
             If BE.IdAlmacen = 0 Then Return 0
+            ' The goods leave the origin (and enter the consignee's warehouse) at the origin's average cost, in soles and in dollars (002), as a transfer's do.
+            For Each d In BE.Detalles
+                d.Costo_Movimiento = Kardex_BL.Costo(d.Codigo_Producto, BE.IdAlmacen) * d.Cantidad : d.Costo_MovimientoD = Kardex_BL.Costo(d.Codigo_Producto, BE.IdAlmacen, "002") * d.Cantidad
+            Next
             Kardex_BL.Grabar(l, BE)
             If BE.Idalmacen_destino > 0 Then
                 BEInverso.IdAlmacen = BE.Idalmacen_destino : BEInverso.idalmacen_origen = BE.IdAlmacen : BEInverso.IdPersona = BE.IdPersona

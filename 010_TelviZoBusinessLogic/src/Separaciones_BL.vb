@@ -98,7 +98,7 @@ Public Class Separaciones_BL
 
     ''' <summary>The lines still to dispatch of the person's separations in the warehouse.</summary>
     Public Function traerDetalleSeparacionesPorResponsable(ByVal Responsable As Object, ByVal IdAlmacen As Object) As DataTable
-        Return Datos.Tabla("SELECT s.fecha, s.glosa, a.almacen, x.*, 0.0 AS atender_ahora, false AS ok FROM (" & Lineas & ") x INNER JOIN separaciones s ON s.idseparacion = x.idseparacion " &
+        Return Datos.Tabla("SELECT s.fecha, s.glosa, a.almacen, x.* FROM (" & Lineas & ") x INNER JOIN separaciones s ON s.idseparacion = x.idseparacion " &
                            "LEFT JOIN almacen a ON a.idalmacen = s.idalmacen WHERE s.responsable = @r AND s.idalmacen = @a AND s.codigo_estado = '01' AND x.por_atender > 0 ORDER BY s.fecha, x.codigo_producto",
                            "@r", CStr(If(Responsable, "")), "@a", CInt(Val(If(IdAlmacen, 0))))
     End Function

@@ -191,7 +191,7 @@ Public Class MayoristaTests
             .Detalles = New List(Of Comodato_BE.detalleBE)({New Comodato_BE.detalleBE With {.codigo_producto = "1000100002", .Cantidad = 3, .Codigo_unimed = "01"}})}
         Dim id = Comodato_BL.nuevo(be)
         Assert.Equal(od, Comodato_BL.traerCabeceraPorID(id).IdOrdenDistribucion)
-        Assert.Equal(3D, CDec(Comodato_BL.liquidacionComodato(od).Rows(0)("cantidad")))
+        Assert.Equal(3D, CDec(Comodato_BL.liquidacionComodatoPrint(od).Rows(0)("cantidad")))
         Assert.True(Comodato_BL.anular(id, 0))
         Assert.Equal(0, Comodato_BL.liquidacionComodato(od).Rows.Count)
     End Sub

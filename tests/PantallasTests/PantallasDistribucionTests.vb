@@ -144,6 +144,22 @@ Public Class PantallasDistribucionTests
         End Try
     End Sub
 
+    ''' <summary>Liquidación Separaciones (116), Actualizar: the responsible's separation in the warehouse is listed with its line still to dispatch.</summary>
+    <Fact>
+    Public Sub Liquidacion_de_separaciones_lista_la_separacion_del_responsable()
+        Dim id = New Separaciones_BL().nuevo(New Separaciones_BE With {.IDALMACEN = 2, .Responsable = "3", .GLOSA = "LIQ SEPARACION", .Detalles = New List(Of Separaciones_BE.DetallesBE) From {
+            New Separaciones_BE.DetallesBE With {.Codigo_producto = "1000100002", .Cantidad = 2}}})
+        Using pantalla As New LiquidiacionSeparaciones
+            pantalla.Show()
+            Ctl(pantalla, "cbAlmacen").EditValue = 2
+            Ctl(pantalla, "cboResponsables").Codigo = "3"
+            pantalla.actualizar()
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
+            Dim fila = DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("idseparacion = " & id).Single()
+            Assert.Equal(2D, CDec(fila("por_atender")))
+        End Using
+    End Sub
+
     ''' <summary>Runs the action picking 4 units of 1000100002 in the product list (ProductosInvetarios) it opens, answering Sí to its confirmations.</summary>
     Friend Shared Sub Eligiendo(accion As Action)
         Using t As New Timer With {.Interval = 200}
