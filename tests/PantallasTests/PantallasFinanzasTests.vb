@@ -1133,4 +1133,13 @@ Public Class PantallasFinanzasTests
         Assert.Equal(dolares(id), dolares(nota))
     End Sub
 
+    ''' <summary>Reg. Doc. Ventas: an invoice of ZAPATILLA from ALMACEN ON WEB (91), where it never entered, takes it out at its dollar average over all
+    ''' warehouses, as its cost in soles (the warehouse's average was none, so it left at US$ 0).</summary>
+    <Fact>
+    Public Sub VentaDeAlmacenSinIngresosSaleAlPromedioEnDolares()
+        Dim promedio = Kardex_BL.buscarCostoPorProductoMoneda("2000100001", 0, "002")
+        Dim id = VentaEnRegDocVentas(Sub(F) Ctl(F, "busAlmacen").EditValue = 91, ("2000100001", 2D))
+        Assert.Equal(Math.Round(2 * promedio, 6), CDec(Ejecutar("SELECT d.costo_movimientod FROM detalle_kardex d JOIN cabecera_documento c ON c.idkardex = d.idkardex WHERE c.idtransaccion = @t", "@t", id)))
+    End Sub
+
 End Class

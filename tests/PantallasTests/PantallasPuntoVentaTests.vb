@@ -377,7 +377,8 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(1D, CDec(Ejecutar("SELECT cantidad_devuelta FROM detalle_documento WHERE idtransaccion = @id", "@id", id)))
         Dim entrada = TelviZo.BusinessLogic.Kardex_BL.traerDetallePorDocVenta(Ejecutar("SELECT idtransaccion FROM cabecera_documento WHERE idtransaccion_referencia = @id", "@id", id)).Rows(0)
         Assert.Equal(10D, CDec(entrada("costo_movimiento")))
-        Assert.Equal(2.5D, CDec(entrada("costo_movimientod")))
+        ' in dollars the exit left at its warehouse's dollar average, not the 2.5 given
+        Assert.Equal(CDec(TelviZo.BusinessLogic.Kardex_BL.traerDetallePorDocVenta(id).Rows(0)("costo_movimientod")), CDec(entrada("costo_movimientod")))
     End Sub
 
     ''' <summary>A sale's manual credit note (VentaRapidaNuevaNCLocal, Imprimir, Manual, DocManual's motive and proposed number, Si): saved as the

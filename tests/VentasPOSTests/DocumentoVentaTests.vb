@@ -72,7 +72,8 @@ Public Class DocumentoVentaTests
         Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), kardex, Nothing)
         Dim linea = Kardex_BL.traerDetallePorDocVenta(id).Rows(0)
         Assert.Equal(30D, CDec(linea("costo_movimiento")))
-        Assert.Equal(7.5D, CDec(linea("costo_movimientod")))
+        ' in dollars at the warehouse's dollar average, as a sale from Reg. Doc. Ventas leaves
+        Assert.Equal(Math.Round(3 * Kardex_BL.buscarCostoPorProductoMoneda(Venta.Producto, 1, "002"), 6), CDec(linea("costo_movimientod")))
     End Sub
 
     ''' <summary>An electronic credit note (069) takes a series of its document's letter: on a boleta a B series, on a factura an F one.</summary>
