@@ -56,9 +56,8 @@ Partial Public Class Man_Erp_Acceso_Edit
             BE.IdAcceso = _Id_Registro
             BE.IdGrupo = cbGrupo.EditValue
             BE.IdAuditoria = IdAuditoria
-            ' Lines of the modules not shown stay as they were.
-            Dim modulo = Val(CStr(cbModulo.EditValue))
-            Dim lineas = If(modulo = 0, New List(Of Erp_Acceso_BE.DetalleBE), BE.Detalles.FindAll(Function(d) CInt(d.IdModulo) <> modulo))
+            ' Lines the grid doesn't show (other modules', the all-programs line: program 0, type 0) stay as they were.
+            Dim lineas = BE.Detalles.FindAll(Function(d) TB.Select("codigo = " & d.Codigo & " AND tipo_acceso = " & CInt(d.TipoAcceso)).Length = 0)
             For Each r As DataRow In TB.Select("ok = True")
                 lineas.Add(New Erp_Acceso_BE.DetalleBE With {.IdModulo = CInt(r("idmodulo")), .Codigo = CInt(r("codigo")), .TipoAcceso = CInt(r("tipo_acceso"))})
             Next

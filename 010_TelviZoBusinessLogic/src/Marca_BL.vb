@@ -14,7 +14,7 @@ Public Class Marca_BL
     End Function
 
     Public Shared Function TraerMarcasPorPersona(ByVal IdPersona As Object) As DataTable
-        Return Datos.Tabla("SELECT x.idpersona, x.codigo_marca, m.marca FROM marca_persona x JOIN marca m ON m.codigo_marca = x.codigo_marca WHERE x.idpersona = @p ORDER BY m.marca",
+        Return Datos.Tabla("SELECT x.idpersona, x.codigo_marca, x.codigo_marca AS idmarca, m.marca FROM marca_persona x JOIN marca m ON m.codigo_marca = x.codigo_marca WHERE x.idpersona = @p ORDER BY m.marca",
                            "@p", CInt(Val(If(IdPersona, 0))))
     End Function
 

@@ -264,12 +264,13 @@ Public Class Persona_BL
     Private Const ColumnasTrabajador As String = "secuencia, fecha_ingreso, codigoestado, idarea, idcargo, idempresa, saludobienvenida, saludodespedida, genero, " &
         "fecha_egreso, idauditoria, usuariocreacion, sucursal, codigo_marca, idsede, maquinacreacion, division, gerencia, flag_egreso"
 
-    ''' <summary>Workers with their data (names as the grid shows them); Filtro is given SQL over c (trabajador).</summary>
+    ''' <summary>Workers (persona_tipo 3) with their data, if any (names as the grid shows them; SECUENCIA null where none); Filtro is given SQL over c (trabajador).</summary>
     Public Shared Function ListarDatosComplementarios(ByVal Filtro As String) As DataTable
         Return Datos.Tabla("SELECT p.idpersona, p.persona AS PERSONA, p.tipo_identidad AS TIPO_IDENTIDAD, p.numero_identidad AS NUMERO_IDENTIDAD, p.fecha_nac AS FECHA_NACIMIENTO, " &
             "c.fecha_ingreso AS FECHA_INGRESO, c.fecha_egreso AS FECHA_EGRESO, c.codigoestado AS CODIGO_ESTADO, c.genero AS GENERO, c.saludobienvenida AS SALUDO_BIENVENIDA, " &
             "c.saludodespedida AS SALUDO_DESPEDIDA, e.empresa AS EMPRESA, a.area AS AREA, g.cargo AS CARGO, c.division AS DIVISION, c.gerencia AS GERENCIA, s.sede AS SEDE, " &
-            "c.idempresa AS IDEMPRESA FROM trabajador c INNER JOIN persona p ON p.idpersona = c.idpersona LEFT JOIN empresa e ON e.idempresa = c.idempresa " &
+            "c.idempresa AS IDEMPRESA, c.secuencia AS SECUENCIA FROM persona p INNER JOIN persona_tipo pt ON pt.idpersona = p.idpersona AND pt.tipo = 3 " &
+            "LEFT JOIN trabajador c ON c.idpersona = p.idpersona LEFT JOIN empresa e ON e.idempresa = c.idempresa " &
             "LEFT JOIN area a ON a.idarea = c.idarea LEFT JOIN cargo g ON g.idcargo = c.idcargo LEFT JOIN sede s ON s.idsede = c.idsede WHERE 1 = 1" &
             Datos.Filtro(Filtro) & " ORDER BY p.persona")
     End Function
@@ -279,9 +280,10 @@ Public Class Persona_BL
                                                               "@id", CInt(Val(If(IdPersona, 0)))), New Persona_BE.TrabajadorBE)
     End Function
 
+    ''' <summary>The worker's first record is secuencia 1: the screens open secuencia 0 as a worker with no record.</summary>
     Public Shared Function NuevoDatosComplementarios(ByVal BE As Persona_BE.TrabajadorBE) As Boolean
         Return Datos.Ejecutar("INSERT INTO trabajador (idpersona, " & ColumnasTrabajador & ") VALUES (@idpersona, " & Parametros(ColumnasTrabajador) & ")",
-                              Datos.DeBE(BE, "@genero", Letra(BE.Genero), "@flag_egreso", Letra(BE.Flag_Egreso), "@fecha_ingreso", BE.FechaIngreso, "@fecha_egreso", BE.FechaEgreso)) > 0
+                              Datos.DeBE(BE, "@secuencia", If(BE.Secuencia = 0, 1, BE.Secuencia), "@genero", Letra(BE.Genero), "@flag_egreso", Letra(BE.Flag_Egreso), "@fecha_ingreso", BE.FechaIngreso, "@fecha_egreso", BE.FechaEgreso)) > 0
     End Function
 
     Public Shared Function ActualizaDatosComplementarios(ByVal BE As Persona_BE.TrabajadorBE) As Boolean

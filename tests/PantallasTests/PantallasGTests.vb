@@ -168,6 +168,22 @@ Public Class PantallasGTests
         End Try
     End Sub
 
+    ''' <summary>Issue 212: a right ticked and saved under (TODOS) on the ADMINISTRADOR grant keeps its all-programs line (program 0, type 0).</summary>
+    <Fact>
+    Public Sub Man_Erp_Acceso_EditConservaLaLineaDeTodosLosProgramas()
+        Try
+            Using pantalla As New Man_Erp_Acceso_Edit With {.Id_Registro = 1}
+                pantalla.Show()
+                DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo = " & CInt(General.ePrograma.Documentos) & " AND acceso = 'Registrar'").Single()("ok") = True
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM erp_acceso_detalle WHERE idacceso = 1 AND codigo = 0 AND tipo_acceso = 0")))
+        Finally
+            Ejecutar("DELETE FROM erp_acceso_detalle WHERE idacceso = 1 AND codigo <> 0")
+            Ejecutar("INSERT INTO erp_acceso_detalle (idacceso, codigo, tipo_acceso) SELECT 1, 0, 0 WHERE NOT EXISTS (SELECT 1 FROM erp_acceso_detalle WHERE idacceso = 1 AND codigo = 0)")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Transferencias_ParametroGrabaLaListaBlancaConSuSemana()
         Dim fecha = New Date(Now.Year, 1, 9)
