@@ -15,6 +15,11 @@ Partial Public Class ProductoBA
         ElseIf codigo_generico.Length = 8 Then
             txtSecuencia.EditValue = Producto_BL.BuscarSecuenciaProductoPadre(txtPadre.EditValue, 916)
         End If
+        ' The sequence comes from table producto alone, so it moves past the codes the plan's other styles already hold (TBCodigos);
+        ' the line's own code (CodigoPadre) is kept.
+        Do While txtPadre.EditValue & txtSecuencia.EditValue <> CodigoPadre AndAlso TBCodigos.Select("codigo_padre='" & txtPadre.EditValue & txtSecuencia.EditValue & "'").Length > 0
+            txtSecuencia.EditValue = (CInt(txtSecuencia.EditValue) + 1).ToString("00")
+        Loop
     End Sub
 
     Private Sub cbMarca_EditValueChanged(sender As Object, e As EventArgs) Handles cbMarca.EditValueChanged

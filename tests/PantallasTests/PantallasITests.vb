@@ -215,6 +215,25 @@ Public Class PantallasITests
         End Try
     End Sub
 
+    ''' <summary>Issue 213: two new styles of one plan with the same season, brand, line and purchase type, each saved in ProductoBA, get two
+    ''' parent codes, so Dashboard BA counts two parents (ProductoBA's load took the sequence again from table producto alone: both got the first).</summary>
+    <Fact>
+    Public Sub PlaneamientoBADosEstilosGrabadosEnProductoBATienenPadresDistintos()
+        Dim plan = CInt(Ejecutar("INSERT INTO plan (titulo, tipo_plan, codigo_estado) VALUES ('PLAN BA 213', 'R', '01') RETURNING idplan"))
+        Ejecutar("INSERT INTO plan_ba (idplan, fase, nombre_estilo, idtemporada, codigo_marca, idcategoria, idlinea, idsublinea, origen) VALUES " &
+                 "(@p, 1, 'CAMISA LINO', 8, 1, 1, 2, 1, 'IMPORTADO'), (@p, 1, 'CAMISA DENIM', 8, 1, 1, 2, 1, 'IMPORTADO')", "@p", plan)
+        Try
+            For Each linea In {"MIN", "MAX"}.Select(Function(m) CInt(Ejecutar("SELECT " & m & "(idplan_ba) FROM plan_ba WHERE idplan = @p", "@p", plan))).ToList()
+                EnProductoBA(plan, linea, Sub(f) Ctl(f, "btnGrabar").PerformClick(), True)
+            Next
+            Assert.Equal(2, CInt(New TelviZo.BusinessLogic.Planeamiento_BL().TraerNroPadresFase(" a.idplan = " & plan).Rows(0)("nro_padres")))
+        Finally
+            Ejecutar("DELETE FROM plan_fase WHERE idplan = @p", "@p", plan)
+            Ejecutar("DELETE FROM plan_ba WHERE idplan = @p", "@p", plan)
+            Ejecutar("DELETE FROM plan WHERE idplan = @p", "@p", plan)
+        End Try
+    End Sub
+
     ''' <summary>Opens the plan as PlanLista's Editar Fase opens a sheet's plan, double-clicks the line and, once ProductoBA shows, hands it to
     ''' accion; with grabar, the plan is saved after.</summary>
     Private Shared Sub EnProductoBA(plan As Integer, linea As Integer, accion As Action(Of ProductoBA), grabar As Boolean)
