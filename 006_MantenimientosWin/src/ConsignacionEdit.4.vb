@@ -154,6 +154,8 @@ Partial Public Class ConsignacionEdit
         BE_Kardex.Codigo_Transportista = 0
         BE_Kardex.Idvendedor = cboVendedor.Codigo
         BE_Kardex.flag_precio_imponible = chIncluyeIGV.EditValue
+        ' The distribution order chosen (under SysJalneLin the finder asks for one), by which the order lists the consignment.
+        If busProyecto.TipoBusqueda = General.eBusqueda_Nuevo.orden_distribucion Then BE_Kardex.Iddistribucion = busProyecto.Codigo
 
         Dim i As Integer = 0
         ' Rows with an empty product code are skipped, so Secuencia numbers only the kept rows,

@@ -12,7 +12,8 @@ Public Class Importar_Excel
     Private ReadOnly Columnas As New List(Of DataColumn)
     ''' <summary>The column every row must fill ("" for none).</summary>
     Protected Clave As String = "codigo_producto"
-    ''' <summary>When True each row's codigo_producto must exist; its name fills "producto" when the sheet leaves it empty.</summary>
+    ''' <summary>When True each row's codigo_producto must exist; its name, unit and tax flag fill "producto", "codigo_unimed" and "flag_inafecto"
+    ''' when the sheet leaves them empty.</summary>
     Protected ValidarProductos As Boolean = True
 
     Public Property Tabla As DataTable
@@ -26,8 +27,9 @@ Public Class Importar_Excel
         Definir()
     End Sub
 
-    ''' <summary>The columns of a product detail: code, name, quantity, price, the stock/cost columns the caller fills in, and the purchase order and
-    ''' requirement the line serves (0: none), which the caller saves.</summary>
+    ''' <summary>The columns of a product detail: code, name, quantity, price, the stock/cost columns the caller fills in, the purchase order and
+    ''' requirement the line serves (0: none), which the caller saves, the parent code and discount a consignment prices the line by, and the
+    ''' product's unit and tax flag, which a consignment saves.</summary>
     Protected Overridable Sub Definir()
         Columna("codigo_producto", GetType(String))
         Columna("producto", GetType(String))
@@ -38,6 +40,10 @@ Public Class Importar_Excel
         Columna("costo_movimientod", GetType(Decimal))
         Columna("idorden", GetType(Integer), 0)
         Columna("idrequerimiento", GetType(Integer), 0)
+        Columna("codigo_padre", GetType(String))
+        Columna("porc_descuento", GetType(Decimal), 0D)
+        Columna("codigo_unimed", GetType(String))
+        Columna("flag_inafecto", GetType(String))
     End Sub
 
     Protected Sub Columna(ByVal Nombre As String, ByVal Tipo As Type, Optional ByVal Defecto As Object = Nothing)
@@ -57,8 +63,10 @@ Public Class Importar_Excel
             Dim BE = Producto_BL.ObtenerLight(r("codigo_producto"))
             If BE Is Nothing Then
                 errores.AppendLine("No existe el producto " & CStr(r("codigo_producto")))
-            ElseIf TB.Columns.Contains("producto") AndAlso IsDBNull(r("producto")) Then
-                r("producto") = BE.Producto
+            Else
+                If TB.Columns.Contains("producto") AndAlso IsDBNull(r("producto")) Then r("producto") = BE.Producto
+                If TB.Columns.Contains("codigo_unimed") AndAlso IsDBNull(r("codigo_unimed")) Then r("codigo_unimed") = BE.Codigo_UniMed
+                If TB.Columns.Contains("flag_inafecto") AndAlso IsDBNull(r("flag_inafecto")) Then r("flag_inafecto") = BE.Flag_Inafecto
             End If
         Next
         Return errores.ToString()

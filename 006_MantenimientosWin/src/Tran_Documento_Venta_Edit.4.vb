@@ -24,8 +24,7 @@ Partial Public Class Tran_Documento_Venta_Edit
 
 #Region "Métodos"
     ''' <summary>
-    ''' This adjusts the screen to the licensed credential. For CyvoVio_5242_111 it must run after
-    ''' TB is created, because it adds columns to that table.
+    ''' This adjusts the screen to the licensed credential.
     ''' </summary>
     Sub personalizar()
         Dim credencial = General.CredencialSistema.ToString
@@ -40,23 +39,6 @@ Partial Public Class Tran_Documento_Venta_Edit
             ColBotellas.Visible = True
             ColCajas.VisibleIndex = 2
             ColBotellas.VisibleIndex = 3
-
-            'creamos las demas colummnas en el datatable para que no salga error 
-            Dim column As DataColumn
-            ' The cajas and botellas columns exist only for this credential. They must be present
-            ' before No_Registrado writes to them. Adding them a second time would throw, so this
-            ' must run only once per table.
-            column = New DataColumn()
-            column.DataType = Type.GetType("System.Int32")
-            column.ColumnName = "cajas"
-            TB.Columns.Add(column)
-            TB.AcceptChanges()
-
-            column = New DataColumn()
-            column.DataType = Type.GetType("System.Int32")
-            column.ColumnName = "botellas"
-            TB.Columns.Add(column)
-            TB.AcceptChanges()
 
             btnCliente.Visible = False
 

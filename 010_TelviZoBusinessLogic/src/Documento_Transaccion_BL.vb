@@ -106,7 +106,8 @@ Public Class Documento_Transaccion_BL
 
     ''' <summary>Lines of the document, with the sales account of the product's accounting line in the plan of the document's year
     ''' (cuenta_vta) and no account of the line's own (cuenta), which posting the sales reads; a product without a parent is its own parent
-    ''' (codigo_padre, producto_padre) and without colour or size has '', as the Detallado print groups the lines by them as text.</summary>
+    ''' (codigo_padre, producto_padre) and without colour or size has '', as the Detallado print groups the lines by them as text; cajas and
+    ''' botellas are 0, for Reg. Doc. Ventas to split the quantity into.</summary>
     Public Shared Function Listar_Todos_Detalles(ByVal IdTransaccion As Object) As DataTable
         Return Datos.Tabla("SELECT a.idtransaccion, a.secuencia, a.codigo_producto, COALESCE(a.producto, p.producto) AS producto, p.codigo_unimed, a.cantidad, a.cantidad_regalo, " &
                            "a.precio_unitario, a.porcentaje_descuento AS porc_descuento, a.importe_descuento AS descuento, a.importe_subtotal, a.importe_subtotal AS importe_subtotal_item, a.importe_impuesto, a.importe_total, " &
@@ -115,7 +116,7 @@ Public Class Documento_Transaccion_BL
                            "AND lc.idplancontable = (SELECT MAX(pc.idplancontable) FROM plan_contable pc WHERE pc.anio = EXTRACT(YEAR FROM h.fecha_documento))) AS cuenta_vta, " &
                            "CAST('' AS varchar(20)) AS cuenta, a.codigo_producto AS codigo, COALESCE(a.producto, p.producto) AS descripcion, CAST('PRODUCTO' AS varchar(20)) AS tipo, " &
                            "CAST('' AS varchar(20)) AS partida, 0 AS codigo_concepto, CAST('' AS varchar(20)) AS mensualidad, 0 AS anio_afiliado, 0 AS mes_afiliado, CAST('' AS varchar(20)) AS placa_afiliado, (SELECT h.idalmacen FROM cabecera_documento h WHERE h.idtransaccion = a.idtransaccion) AS idalmacen, " &
-                           "um.unidad_medida, CAST('' AS varchar(200)) AS glosa, COALESCE(p.codigo_padre, a.codigo_producto) AS codigo_padre, COALESCE(p.producto_padre, a.producto, p.producto) AS producto_padre, COALESCE(p.color, '') AS color, COALESCE(p.color, '') AS codigo_color, COALESCE(p.talla, '') AS talla, CAST(NULL AS varchar(200)) AS producto2, a.codigo_unimed_sunat, 'N' AS flag_titulo, 'N' AS flag_promocion, 0 AS precio_titulo, CAST(NULL AS varchar(20)) AS numero_guia, 0 AS idkardex " &
+                           "um.unidad_medida, CAST('' AS varchar(200)) AS glosa, COALESCE(p.codigo_padre, a.codigo_producto) AS codigo_padre, COALESCE(p.producto_padre, a.producto, p.producto) AS producto_padre, COALESCE(p.color, '') AS color, COALESCE(p.color, '') AS codigo_color, COALESCE(p.talla, '') AS talla, CAST(NULL AS varchar(200)) AS producto2, a.codigo_unimed_sunat, 'N' AS flag_titulo, 'N' AS flag_promocion, 0 AS precio_titulo, CAST(NULL AS varchar(20)) AS numero_guia, 0 AS idkardex, 0 AS cajas, 0 AS botellas " &
                            "FROM detalle_documento a " &
                            "LEFT JOIN producto p ON p.codigo_producto = a.codigo_producto LEFT JOIN unidad_medida um ON um.codigo_unimed = p.codigo_unimed LEFT JOIN cabecera_documento r ON r.idtransaccion = a.idtransaccion_percepcion WHERE a.idtransaccion = @id ORDER BY a.secuencia",
                            "@id", CInt(Val(If(IdTransaccion, 0))))

@@ -13,6 +13,11 @@ Public Class RptOrdenComprWelrorel
     Inherits ReporteBase
     Public Sub New()
         Disenar("Orden de compra", "documento,fecha,fecha_entrega,proveedor,proveedor_representante_ruc,proveedor_direccion,forma_pago,condicion_pago,moneda_oc,almacen_abreviado,comprador", "item,codigo_producto,producto,um,cantidad,precio_unitario,det_importe_total", "", "cab_importe_subtotal,cab_importe_descuento,cab_importe_impuesto,cab_importe_total,numeros_letras,cab_observacion")
+        ' The route's approvers: under Presupuestos a block of HTML (one name a line), which a rich text shows as such.
+        Agregar(ReportHeader, New XRLabel With {.Text = "Usuario aprobador:"}, 0, 200)
+        Dim aprobadores As New XRRichText With {.Name = "lb_usuario_aprobador"}
+        aprobadores.DataBindings.Add("Html", Nothing, "usuario_aprobador")
+        Agregar(ReportHeader, aprobadores, 200, 450, True)
     End Sub
 End Class
 

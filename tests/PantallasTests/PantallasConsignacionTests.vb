@@ -53,6 +53,55 @@ Public Class PantallasConsignacionTests
         End Try
     End Sub
 
+    ''' <summary>A new consignment whose lines Importar brings from a sheet of codigo_producto, cantidad and precio_unitario (two rows): Aceptar
+    ''' adds both, priced by the customer's list, and Grabar saves them (issue 214).</summary>
+    <Fact>
+    Public Sub Consignacion_con_lineas_importadas_se_graba()
+        Dim glosa = "CONSIGNACION " & Now.Ticks, hoja = IO.Path.Combine(IO.Path.GetTempPath(), "consignacion" & Now.Ticks & ".xlsx")
+        Dim filas As New DataTable
+        filas.Columns.Add("codigo_producto") : filas.Columns.Add("cantidad") : filas.Columns.Add("precio_unitario")
+        filas.Rows.Add("2000100001", "1", "149") : filas.Rows.Add("3000100001", "4", "2.5")
+        Using g As New DevExpress.XtraGrid.GridControl With {.MainView = New DevExpress.XtraGrid.Views.Grid.GridView, .DataSource = filas}
+            g.ExportToXlsx(hoja)
+        End Using
+        ' the import dialog's Abrir (once) on the sheet typed into the file dialog it opens, then its Aceptar
+        Dim abierto = False
+        Dim importar As EventHandler = Sub(s, e)
+                                           For Each f In Application.OpenForms.OfType(Of Importar_Excel).Where(Function(x) Not abierto).ToList()
+                                               abierto = True
+                                               f.Abrir()
+                                               f.Aceptar()
+                                           Next
+                                       End Sub
+        Dim archivo As EventHandler = Sub(s, e)
+                                          For Each f In Application.OpenForms.OfType(Of Importar_Excel).ToList()
+                                              Dim d As FileDialog = Ctl(f, "OpenFileDialog1")
+                                              Dim campo = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(d)
+                                              If Not CType(campo("form"), Form).Visible Then Continue For
+                                              CType(campo("fileNameComboBox"), ComboBox).Text = hoja
+                                              CType(campo("openSaveButton"), Button).PerformClick()
+                                          Next
+                                      End Sub
+        Try
+            Using pantalla As New ConsignacionEdit With {.Codigo_documento = "008", .Flag_consignacion = "S"}, t1 As New Timer With {.Interval = 200}, t2 As New Timer With {.Interval = 200}
+                AddHandler t1.Tick, importar
+                AddHandler t2.Tick, archivo
+                t1.Start() : t2.Start()
+                pantalla.Show()
+                Ctl(pantalla, "busCliente").Codigo = "15"
+                Ctl(pantalla, "txtObs").EditValue = glosa
+                Ctl(pantalla, "btnImportar").PerformClick()
+                t1.Stop() : t2.Stop()
+                Confirmando(Sub() Ctl(pantalla, "btnGrabar").PerformClick())
+            End Using
+            Assert.Equal("2000100001 1;3000100001 4", Convert.ToString(Ejecutar("SELECT string_agg(d.codigo_producto || ' ' || CAST(d.cantidad AS int), ';' ORDER BY d.codigo_producto) " &
+                                                                           "FROM detalle_kardex d JOIN kardex k ON k.idkardex = d.idkardex WHERE k.glosa = @g", "@g", glosa)))
+        Finally
+            Kardex_BL.Anula(CInt(Ejecutar("SELECT COALESCE(MAX(idkardex), 0) FROM kardex WHERE glosa = @g", "@g", glosa)), 0)
+            IO.File.Delete(hoja)
+        End Try
+    End Sub
+
     ''' <summary>Liquidación de Consignaciones (25, its menu row): a consignment line ticked with 2 of its 3 Por Facturar, Genera Factura opens
     ''' Reg. Doc. Ventas with them as a consignment sale, whose Grabar invoices them and settles them (1 still offered) without taking the goods
     ''' out again; the invoice annulled in Reg. Doc. Ventas (51), the 3 are offered again and the stock is as it was.</summary>

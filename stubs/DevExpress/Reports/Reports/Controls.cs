@@ -267,6 +267,10 @@ namespace DevExpress.XtraReports.UI
     {
         string rtf;
         public string Rtf { get { return rtf; } set { rtf = value; Text = PlainText(value); } }
+        string html;
+        /// <summary>HTML (a binding's "Html" sets it): its text, a line per br, p or div, without the tags.</summary>
+        public string Html { get { return html; } set { html = value; Text = System.Net.WebUtility.HtmlDecode(System.Text.RegularExpressions.Regex.Replace(
+            System.Text.RegularExpressions.Regex.Replace(value ?? "", @"<br\s*/?>|</(p|div)>", Environment.NewLine, System.Text.RegularExpressions.RegexOptions.IgnoreCase), "<[^>]*>", "")).TrimEnd(); } }
 
         static string PlainText(string rtf)
         {

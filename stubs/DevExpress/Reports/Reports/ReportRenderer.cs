@@ -238,7 +238,7 @@ namespace DevExpress.XtraReports.UI
         {
             if (!designTexts.ContainsKey(c)) designTexts[c] = c.Text;
             var template = designTexts[c] ?? "";
-            var binding = c.DataBindings["Text"];
+            var binding = c.DataBindings["Text"] ?? (c is XRRichText ? c.DataBindings["Html"] : null);
             var label = c as XRLabel;
             var summary = label?.Summary;
             string field = binding != null && !(binding.DataSource is Parameters.Parameter) ? binding.DataMember : SingleField(c, template);
@@ -256,6 +256,7 @@ namespace DevExpress.XtraReports.UI
             {
                 var value = binding.DataSource is Parameters.Parameter p ? p.Value : GetValue(scope.Row, binding.DataMember, scope.Member);
                 var format = !string.IsNullOrEmpty(binding.FormatString) ? binding.FormatString : label?.TextFormatString;
+                if (binding.PropertyName == "Html") { ((XRRichText)c).Html = FormatValue(value, format); return; }
                 c.Text = FormatValue(value, format);
                 if (label != null && c.Text.Length == 0 && !string.IsNullOrEmpty(label.NullValueText)) c.Text = label.NullValueText;
                 return;
