@@ -74,9 +74,10 @@ INSERT INTO mb_demo.reposicion_rol_pedido (periodo, semana, fecha, dia_lunes, di
   SELECT y, w, make_date(y, 1, 1) + (w * 7), -3, -4 FROM generate_series(2025, 2028) y, generate_series(0, 54) w
   WHERE NOT EXISTS (SELECT 1 FROM mb_demo.reposicion_rol_pedido);
 -- The distribution centre is the origin (flag_cd) that the fabric and supplies requirement (Tran_Requerimiento_Kardex_Edit_TRF) offers; no screen sets it.
-INSERT INTO mb_demo.reposicion_local (idlocal, codigo, local, abreviado, idalmacen, idempresa, idsucursal, flag_corner, flag_cd, prioridad, curva_minima, curva_maxima, flag_lunes, flag_jueves)
-  VALUES (1, '999', 'CENTRO DE DISTRIBUCION', 'CD', 1, 1, 1, 'N', 'S', 0, 0, 0, 'N', 'N'),
-         (2, '001', 'TIENDA PRINCIPAL', 'T001', 2, 1, 1, 'N', 'N', 1, 2, 6, 'S', 'S') ON CONFLICT DO NOTHING;
+-- The store sells brand 1 (TELVIZO): Reposiciones Local's editor (MaestroRepo) lists a brand's stores.
+INSERT INTO mb_demo.reposicion_local (idlocal, codigo, local, abreviado, idalmacen, idempresa, idsucursal, flag_corner, flag_cd, prioridad, curva_minima, curva_maxima, flag_lunes, flag_jueves, codigo_marca)
+  VALUES (1, '999', 'CENTRO DE DISTRIBUCION', 'CD', 1, 1, 1, 'N', 'S', 0, 0, 0, 'N', 'N', NULL),
+         (2, '001', 'TIENDA PRINCIPAL', 'T001', 2, 1, 1, 'N', 'N', 1, 2, 6, 'S', 'S', 1) ON CONFLICT DO NOTHING;
 SELECT setval(pg_get_serial_sequence('mb_demo.reposicion_local', 'idlocal'), 10);
 -- The distribution centre's warehouses of fabrics (510) and supplies (511) that the fabric and supplies requirement
 -- (Tran_Requerimiento_Kardex_Edit_TRF) names by id as the origin of a local other than the code's own CD (31).

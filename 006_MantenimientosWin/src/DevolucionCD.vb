@@ -175,8 +175,12 @@ Public Class DevolucionCD
                     ' it.
                     Grabar_Parte()
 
+                    ' The goods enter the destination warehouse by the movement's inverse (an entry), with the exit's lines at their cost, as
+                    ' Mov. Internos saves a transfer.
+                    Dim BEMovInverso As New Kardex_BE With {.IdAlmacen = BE.Idalmacen_destino, .idalmacen_origen = BE.IdAlmacen, .Codigo_Documento = "007", .Fecha = BE.Fecha,
+                        .Fecha_traslado = BE.Fecha_traslado, .IdMovimiento = BEMovimiento.IdMovimiento_Inverso, .Codigo_Moneda = "01", .idreposicion = BE.idreposicion, .Codigo_Estado = "10"}
                     ' A result of 0 is the only failure signal checked.
-                    Dim resultado As Integer = Kardex_BL.Nuevo(BE, Nothing, Nothing, Nothing, Nothing)
+                    Dim resultado As Integer = Kardex_BL.Nuevo(BE, BEMovInverso, Nothing, Nothing, Nothing)
 
                     If resultado = 0 Then
                         AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", "", My.Resources.problema)
@@ -197,6 +201,7 @@ Public Class DevolucionCD
         BE.IdKardex = Nothing
         BE.idreposicion = gvPrincipal.GetFocusedRowCellValue("idreposicion")
         BE.IdAlmacen = gvPrincipal.GetFocusedRowCellValue("idalmacen_origen")
+        BE.Idalmacen_destino = gvPrincipal.GetFocusedRowCellValue("idalmacen_destino")
         BE.Numero_Documento = 0
 
 
@@ -249,10 +254,12 @@ Public Class DevolucionCD
 
             DE.Precio_Unitario = precio
             DE.Valor_manual = "N"
+            ' Only the first branch runs: the line leaves (and enters the destination) at the origin warehouse's average cost, its
+            ' total in soles and in dollars.
             Select Case "01"
                 Case "01"
-                    DE.Costo_Movimiento = 0
-                    DE.Costo_MovimientoD = 0
+                    DE.Costo_Movimiento = Kardex_BL.buscarCostoPorProducto(DE.Codigo_Producto, BE.IdAlmacen) * DE.Cantidad
+                    DE.Costo_MovimientoD = Kardex_BL.buscarCostoPorProductoMoneda(DE.Codigo_Producto, BE.IdAlmacen, "002") * DE.Cantidad
                 Case "02"
                     DE.Costo_Movimiento = 0
                     DE.Costo_MovimientoD = 0

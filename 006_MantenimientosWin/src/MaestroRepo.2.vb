@@ -86,7 +86,7 @@ Partial Public Class MaestroRepo
         TBTienda = ReposicionesLocal_BL.traerTiendasPorMarca(" codigo_estado='01'")
         TBTienda.Columns.Add("ok", GetType(System.Boolean))
         TBTienda.Columns.Add("iditem_temporada", GetType(System.Int32), 0)
-        TBTienda.Columns.Add("codigo_marca", GetType(System.Int32), 0)
+        ' Its codigo_marca, the store's brand that the store grid is filtered on, comes with the stores.
         TBTienda.AcceptChanges()
 
         TBRepoLocal = BL.TraerRepoLocal(0, "")
@@ -123,7 +123,7 @@ Partial Public Class MaestroRepo
         TBLineas.Columns.Add("iditem_temporada", GetType(System.Int32), 0)
         TBLineas.Columns.Add("codigo_marca", GetType(System.Int32), 0)
         TBLineas.Columns.Add("idlocal", GetType(System.Int32), 0)
-        TBLineas.Columns.Add("idcategoria", GetType(System.Int32), 0)
+        ' Its idcategoria, the line's category that the line grid is filtered on, comes with the lines.
         TBLineas.AcceptChanges()
 
         TBRepoLinea = BL.TraerRepoLineas(0, "", 0, 0)

@@ -104,7 +104,7 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit_TRF
 
     Public Sub recalcular_stock()
         TBStock = Nothing
-        TBStock = BLKardex.StockActual("R", cboLocalOrigen.Codigo)
+        TBStock = BLKardex.StockActual("R", busAlmacenOrigen.Codigo)
         For Each dr In TB.Rows
             Dim dr_cantidad() As DataRow = TBStock.Select("codigo_producto='" & dr("codigo_producto") & "'")
             For Each drp As DataRow In dr_cantidad

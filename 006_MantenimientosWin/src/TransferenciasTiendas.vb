@@ -151,8 +151,12 @@ Public Class TransferenciasTiendas
                     ' its IdMovimiento. It also overwrites Fecha and IdAlmacen set just above.
                     Grabar_Parte()
 
+                    ' The goods enter the destination warehouse by the movement's inverse (an entry), with the exit's lines at their cost, as
+                    ' Mov. Internos saves a transfer.
+                    Dim BEMovInverso As New Kardex_BE With {.IdAlmacen = BE.Idalmacen_destino, .idalmacen_origen = BE.IdAlmacen, .Codigo_Documento = "007", .Fecha = BE.Fecha,
+                        .Fecha_traslado = BE.Fecha_traslado, .IdMovimiento = BEMovimiento.IdMovimiento_Inverso, .Codigo_Moneda = "01", .idreposicion = BE.idreposicion, .Codigo_Estado = "10"}
                     Dim id As Int32
-                    id = Kardex_BL.Nuevo(BE, Nothing, Nothing, Nothing, Nothing)
+                    id = Kardex_BL.Nuevo(BE, BEMovInverso, Nothing, Nothing, Nothing)
 
                     ' A returned id of 0 is the only failure signal checked here.
                     If id = 0 Then
@@ -174,6 +178,7 @@ Public Class TransferenciasTiendas
             .IdKardex = 0
             .idreposicion = CInt(gvPrincipal.GetFocusedRowCellValue("idreposicion"))
             .IdAlmacen = CInt(gvPrincipal.GetFocusedRowCellValue("idalmacen_origen"))
+            .Idalmacen_destino = CInt(gvPrincipal.GetFocusedRowCellValue("idalmacen_destino"))
             .Numero_Documento = 0
             .Numero_Serie = 0
             .IdAuditoria = 0
@@ -221,12 +226,12 @@ Public Class TransferenciasTiendas
                 .Precio_Unitario = Precio_Unitario
                 .Valor_manual = "N"
                 Const CostoMovimiento As Decimal = 0
-                ' codigo_moneda is the constant "01", so only the first branch runs, and both
-                ' branches set the same zero cost.
+                ' codigo_moneda is the constant "01", so only the first branch runs: the line leaves (and enters the
+                ' destination) at the origin warehouse's average cost, its total in soles and in dollars.
                 Select Case codigo_moneda
                     Case "01"
-                        .Costo_Movimiento = CostoMovimiento
-                        .Costo_MovimientoD = CostoMovimiento
+                        .Costo_Movimiento = Kardex_BL.buscarCostoPorProducto(.Codigo_Producto, BE.IdAlmacen) * .Cantidad
+                        .Costo_MovimientoD = Kardex_BL.buscarCostoPorProductoMoneda(.Codigo_Producto, BE.IdAlmacen, "002") * .Cantidad
                     Case "02"
                         .Costo_Movimiento = CostoMovimiento
                         .Costo_MovimientoD = CostoMovimiento

@@ -434,10 +434,10 @@ Public Class Producto_BL
         Return Datos.Tabla(sql & " ORDER BY a.producto", p.ToArray())
     End Function
 
-    ''' <summary>The limits of the product in the warehouse (keys idalmacen, codigo_producto, minimo, maximo; empty when none).</summary>
+    ''' <summary>The limits of the product in the warehouse (keys idalmacen, codigo_producto, tope_minimo, tope_maximo, as TopeEdit reads them; empty when none).</summary>
     Public Shared Function buscarTope(ByVal IdAlmacen As Object, ByVal Codigo_Producto As Object) As Hashtable
         Dim h As New Hashtable
-        Dim dt = Datos.Tabla("SELECT idalmacen, codigo_producto, minimo, maximo FROM producto_tope WHERE idalmacen = @a AND codigo_producto = @c",
+        Dim dt = Datos.Tabla("SELECT idalmacen, codigo_producto, minimo AS tope_minimo, maximo AS tope_maximo FROM producto_tope WHERE idalmacen = @a AND codigo_producto = @c",
                              "@a", CInt(Val(If(IdAlmacen, 0))), "@c", CStr(If(Codigo_Producto, "")))
         If dt.Rows.Count > 0 Then
             For Each col As DataColumn In dt.Columns

@@ -8,7 +8,7 @@ Public Class ReposicionesPlantillaCurvas_BL
     End Function
 
     Public Shared Function Obtener(ByVal IdCurva As Integer) As ReposicionesPlantillaCurvas_BE
-        Return Datos.Obtener(Of ReposicionesPlantillaCurvas_BE)("SELECT * FROM reposicion_plantilla_curvas WHERE idcurva = @id", "@id", IdCurva)
+        Return If(Datos.Obtener(Of ReposicionesPlantillaCurvas_BE)("SELECT * FROM reposicion_plantilla_curvas WHERE idcurva = @id", "@id", IdCurva), New ReposicionesPlantillaCurvas_BE)
     End Function
 
     Public Shared Function Nuevo(ByVal BE As ReposicionesPlantillaCurvas_BE) As Boolean

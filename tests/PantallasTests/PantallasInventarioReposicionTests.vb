@@ -99,6 +99,8 @@ Public Class PantallasInventarioReposicionTests
     <Fact>
     Public Sub RequerimientoDeSuministrosDesdeElCDSeGraba()
         Dim glosa = "AVIOS " & Now.Ticks
+        ' a unit of each in the origin the CD offers (CD SUMINISTROS), whose stock the lines are checked against (issue 220)
+        For Each p In {"1000100001", "1000100002"} : Parte(511, True, p, 1, 10, Now) : Next
         Confirmando(Sub()
                         Using pantalla As New Tran_Requerimiento_Kardex_Edit_TRF
                             pantalla.Id_Registro = 0
@@ -253,28 +255,49 @@ Public Class PantallasInventarioReposicionTests
     <Fact>
     Public Sub SalidaDeTransferenciaTipo1Y2LlevaMovimiento()
         For Each caso In {New Tuple(Of Form, Integer)(New TransferenciasTiendas, 1), New Tuple(Of Form, Integer)(New DevolucionCD, 2)}
-            Dim id = CInt(Ejecutar("INSERT INTO reposicion_cabecera (idalmacen_origen, idalmacen_destino, codigo_estado, fecha_emision, idtipo, glosa) " &
-                                   "VALUES (1, 2, '09', @f, @t, 'PRUEBA I59') RETURNING idreposicion", "@f", Now, "@t", caso.Item2))
-            Ejecutar("INSERT INTO reposicion_detalle (idreposicion, iditem, codigo_producto, cantidad) VALUES (@r, 1, '1000100001', 1)", "@r", id)
-            Using pantalla = caso.Item1
-                pantalla.Show()
-                ' the list's own load first, which would bind its table over the one set below
-                Esperar(Function() Ctl(pantalla, "gcPrincipal").DataSource IsNot Nothing)
-                Ctl(pantalla, "deFechaInicio").EditValue = Today
-                Ctl(pantalla, "deFechaFin").EditValue = Today
-                Ctl(pantalla, "gcPrincipal").DataSource = Reposiciones_BL.transferenciaPorTienda(Today, Today, 1, "a.idreposicion = " & id)
-                ' the lines its dispatch (TransferenciaTiendaEdit) hands back, one unit dispatched
-                Dim despacho = Reposiciones_BL.Listar_Todos_Detalle(id)
-                despacho.Columns.Add("por_despachar", GetType(Decimal))
-                despacho.Columns.Add("codigo_unimed")
-                despacho.Rows(0)("por_despachar") = 1D
-                despacho.Rows(0)("codigo_unimed") = "01"
-                pantalla.GetType().GetField("TBTemp", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, despacho)
-                Confirmando(Sub() CallByName(pantalla, "recepcionar", CallType.Method))
-            End Using
-            Assert.Equal(3, CInt(Ejecutar("SELECT idmovimiento FROM kardex WHERE idreposicion = @r", "@r", id)))
+            Dim id = Despacho(caso.Item1, caso.Item2, "1000100001")
+            Assert.Equal(3, CInt(Ejecutar("SELECT idmovimiento FROM kardex WHERE idreposicion = @r AND tipo_movimiento = 'S'", "@r", id)))
         Next
     End Sub
+
+    ''' <summary>Transferencias (264): a unit dispatched from ALMACEN PRINCIPAL, received in Recepción de Partes de Salida (210, which opens its
+    ''' parte in ParteEdit), is in ALMACEN TIENDA at the origin's average cost (issue 220).</summary>
+    <Fact>
+    Public Sub TransferenciaDespachadaYRecepcionadaEntraAlAlmacenDestino()
+        Dim p = Producto(Today.AddDays(-1))
+        Dim id = Despacho(New TransferenciasTiendas, 1, p)
+        Using edicion As New ParteEdit With {.IdRegistro = CInt(Ejecutar("SELECT idkardex FROM kardex WHERE idreposicion = @r AND tipo_movimiento = 'S'", "@r", id)),
+            .Codigo_Documento = "008", .Flag_Recepcion = True, .origenForm = 2}
+            edicion.Show()
+            Confirmando(Sub() Ctl(edicion, "btnRepcepcionar").PerformClick(), "RECIBIDO CONFORME")
+        End Using
+        Assert.Equal({1D, 5D}, {Kardex_BL.buscarStock(p, 2), Kardex_BL.buscarCostoPorProducto(p, 2)})
+    End Sub
+
+    ''' <summary>A transfer of the type of a unit of the product from ALMACEN PRINCIPAL to ALMACEN TIENDA, dispatched in the screen (Nuevo Salida
+    ''' after its dispatch, TransferenciaTiendaEdit, hands back the line), answered Sí; its id.</summary>
+    Private Shared Function Despacho(pantalla As Form, tipo As Integer, p As String) As Integer
+        Dim id = CInt(Ejecutar("INSERT INTO reposicion_cabecera (idalmacen_origen, idalmacen_destino, codigo_estado, fecha_emision, idtipo, glosa) " &
+                               "VALUES (1, 2, '09', @f, @t, 'PRUEBA I59') RETURNING idreposicion", "@f", Now, "@t", tipo))
+        Ejecutar("INSERT INTO reposicion_detalle (idreposicion, iditem, codigo_producto, cantidad) VALUES (@r, 1, @p, 1)", "@r", id, "@p", p)
+        Using pantalla
+            pantalla.Show()
+            ' the list's own load first, which would bind its table over the one set below
+            Esperar(Function() Ctl(pantalla, "gcPrincipal").DataSource IsNot Nothing)
+            Ctl(pantalla, "deFechaInicio").EditValue = Today
+            Ctl(pantalla, "deFechaFin").EditValue = Today
+            Ctl(pantalla, "gcPrincipal").DataSource = Reposiciones_BL.transferenciaPorTienda(Today, Today, 1, "a.idreposicion = " & id)
+            ' the lines its dispatch (TransferenciaTiendaEdit) hands back, one unit dispatched
+            Dim lineas = Reposiciones_BL.Listar_Todos_Detalle(id)
+            lineas.Columns.Add("por_despachar", GetType(Decimal))
+            lineas.Columns.Add("codigo_unimed")
+            lineas.Rows(0)("por_despachar") = 1D
+            lineas.Rows(0)("codigo_unimed") = "01"
+            pantalla.GetType().GetField("TBTemp", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, lineas)
+            Confirmando(Sub() CallByName(pantalla, "recepcionar", CallType.Method))
+        End Using
+        Return id
+    End Function
 
     ''' <summary>Recalcular Stock of a warehouse values each exit of its products at the average cost of the entries before it.</summary>
     <Fact>
