@@ -65,20 +65,19 @@ Public Class Comodato_BL
                            "@id", CInt(Val(If(Idcomodato, 0))))
     End Function
 
+    ''' <summary>The loan documents, one row each (fecha_documento: its date of issue, as the route's liquidation names it).</summary>
+    Private Const Cabeceras As String = "SELECT a.idcomodato, a.idcomodato AS iddocumento, a.codigo_documento, d.abreviado || '-' || CAST(a.serie AS varchar(5)) || '-' || CAST(a.numero_documento AS varchar(10)) AS documento, " &
+        "a.fecha_emision, a.fecha_emision AS fecha_documento, a.fecha_cierre, p.persona, p.numero_identidad AS ruc, v.vendedor, a.iddistribucion, a.referencia, a.observacion, a.codigo_estado, e.estado, a.idauditoria " &
+        "FROM comodato a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN persona p ON p.idpersona = a.idpersona " &
+        "LEFT JOIN vendedor v ON v.codigo_vendedor = a.idvendedor LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1"
+
     Public Shared Function listaCabecerasPorFecha(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
-        Return Datos.Tabla("SELECT a.idcomodato, a.idcomodato AS iddocumento, a.codigo_documento, d.abreviado || '-' || CAST(a.serie AS varchar(5)) || '-' || CAST(a.numero_documento AS varchar(10)) AS documento, " &
-                           "a.fecha_emision, a.fecha_cierre, p.persona, p.numero_identidad AS ruc, v.vendedor, a.iddistribucion, a.referencia, a.observacion, a.codigo_estado, e.estado, a.idauditoria " &
-                           "FROM comodato a LEFT JOIN documento d ON d.codigo_documento = a.codigo_documento LEFT JOIN persona p ON p.idpersona = a.idpersona " &
-                           "LEFT JOIN vendedor v ON v.codigo_vendedor = a.idvendedor LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE 1 = 1" &
-                           Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_emision") & " ORDER BY a.fecha_emision DESC", "@ini", FechaIni, "@fin", FechaFin)
+        Return Datos.Tabla(Cabeceras & Pedidos_BL.Periodo(FechaIni, FechaFin, "a.fecha_emision") & " ORDER BY a.fecha_emision DESC", "@ini", FechaIni, "@fin", FechaFin)
     End Function
 
     ''' <summary>The loan documents of the route, one row each with its date and state (liquidation of the distribution order).</summary>
     Public Shared Function liquidacionComodato(ByVal Iddistribucion As Object) As DataTable
-        Return Datos.Tabla("SELECT a.idcomodato, a.idcomodato AS iddocumento, doc.abreviado || '-' || CAST(a.serie AS varchar(5)) || '-' || CAST(a.numero_documento AS varchar(10)) AS documento, " &
-            "a.fecha_emision AS fecha_documento, p.persona, a.codigo_estado, e.estado, a.idauditoria FROM comodato a LEFT JOIN documento doc ON doc.codigo_documento = a.codigo_documento " &
-            "LEFT JOIN persona p ON p.idpersona = a.idpersona LEFT JOIN estado e ON e.codigo_estado = a.codigo_estado WHERE a.iddistribucion = @id AND a.codigo_estado <> '05' ORDER BY a.idcomodato",
-            "@id", CInt(Val(If(Iddistribucion, 0))))
+        Return Datos.Tabla(Cabeceras & " AND a.iddistribucion = @id AND a.codigo_estado <> '05' ORDER BY a.idcomodato", "@id", CInt(Val(If(Iddistribucion, 0))))
     End Function
 
     Public Shared Function liquidacionComodatoPrint(ByVal Iddistribucion As Integer) As DataTable

@@ -580,7 +580,7 @@ Public Class Kardex_BL
     ''' product's stock in the warehouses of the requirement's company (stock_empresa), in all (stock_grupo), and in all less what open requirements still ask for (Stock_total_neto).</summary>
     Public Shared Function Listar_Analisis_RQ(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
         Dim existencias = "(SELECT " & Stock & " FROM kardex k JOIN detalle_kardex d ON d.idkardex = k.idkardex JOIN almacen ak ON ak.idalmacen = k.idalmacen WHERE k.codigo_estado <> '05' AND d.codigo_producto = x.codigo_producto"
-        Return Datos.Tabla("SELECT x.*, COALESCE(" & existencias & " AND ak.idempresa = x.idempresa), 0) AS stock_empresa, COALESCE(" & existencias & "), 0) AS stock_grupo, COALESCE(" & existencias & "), 0) - " &
+        Return Datos.Tabla("SELECT x.*, COALESCE(" & existencias & " AND ak.idempresa = x.idempresa), 0) AS stock_empresa, g.stock_grupo, g.stock_grupo - " &
             "(SELECT COALESCE(SUM(q.cantidad - q.cantidad_atendida), 0) FROM requerimiento_kardex_detalle q JOIN requerimiento_kardex rq ON rq.idrequerimiento = q.idrequerimiento " &
             "WHERE q.codigo_producto = x.codigo_producto AND rq.codigo_estado <> '05' AND q.cantidad > q.cantidad_atendida) AS Stock_total_neto FROM (" &
             "SELECT r.idrequerimiento, CAST(r.numero_serie AS varchar(10)) || '-' || CAST(r.numero_documento AS varchar(20)) AS documento, r.numero_documento, r.fecha_requerimiento, " &
@@ -589,7 +589,8 @@ Public Class Kardex_BL
             "AND r.idrequerimiento IN (k.idrequerimiento, d2.idrequerimiento) AND d2.codigo_producto = d.codigo_producto) AS fecha_atendido, e.estado, r.obs " &
             "FROM requerimiento_kardex r JOIN requerimiento_kardex_detalle d ON d.idrequerimiento = r.idrequerimiento " &
             "LEFT JOIN almacen al ON al.idalmacen = COALESCE(NULLIF(r.idalmacen, 0), r.idalmacen_origen) LEFT JOIN empresa em ON em.idempresa = al.idempresa LEFT JOIN estado e ON e.codigo_estado = r.codigo_estado " &
-            "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE r.codigo_estado <> '05' AND r.fecha_requerimiento >= @d AND r.fecha_requerimiento < @h) x ORDER BY x.fecha_requerimiento",
+            "LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto WHERE r.codigo_estado <> '05' AND r.fecha_requerimiento >= @d AND r.fecha_requerimiento < @h) x " &
+            "CROSS JOIN LATERAL (SELECT COALESCE(" & existencias & "), 0) AS stock_grupo) g ORDER BY x.fecha_requerimiento",
             "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
     End Function
 

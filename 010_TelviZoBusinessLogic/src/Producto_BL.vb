@@ -85,10 +85,10 @@ Public Class Producto_BL
         Dim items = String.Join(", ", Array.ConvertAll({"SUBCATEGORIA", "MATERIAL", "VIGENCIA"}, Function(c) "(SELECT MAX(i.item) FROM producto_caracteristica x JOIN caracteristica_item i " &
             "ON i.iditem = x.iditem JOIN caracteristica k ON k.idcaracteristica = x.idcaracteristica WHERE x.codigo_producto = a.codigo_producto AND k.identificador = '" & c & "') AS " & c.ToLower()))
         ' to pick for an agreement (ok, cantidad): the agreement not annulled that already holds it (documento, flag_acuerdo)
-        Dim acuerdo = "(SELECT 'AC-' || CAST(MAX(ad.idacuerdo) AS varchar(10)) FROM acuerdo_proveedor_detalle ad JOIN acuerdo_proveedor ap ON ap.idacuerdo = ad.idacuerdo " &
-            "WHERE ad.codigo_producto = a.codigo_producto AND ap.codigo_estado <> '05')"
         sql = sql.Replace(" FROM producto a ", ", (SELECT f.usuario_comprador FROM familia_categoria f WHERE f.idcategoria = a.codigo_categoria) AS comprador, " & items &
-            ", FALSE AS ok, 0.0 AS cantidad, " & acuerdo & " AS documento, CASE WHEN " & acuerdo & " IS NULL THEN 'N' ELSE 'S' END AS flag_acuerdo FROM producto a ")
+            ", FALSE AS ok, 0.0 AS cantidad, ac.documento, CASE WHEN ac.documento IS NULL THEN 'N' ELSE 'S' END AS flag_acuerdo FROM producto a " &
+            "LEFT JOIN LATERAL (SELECT 'AC-' || CAST(MAX(ad.idacuerdo) AS varchar(10)) AS documento FROM acuerdo_proveedor_detalle ad JOIN acuerdo_proveedor ap ON ap.idacuerdo = ad.idacuerdo " &
+            "WHERE ad.codigo_producto = a.codigo_producto AND ap.codigo_estado <> '05') ac ON TRUE ")
         ' one brand, or the brands checked in Man_Producto (their codes as an array)
         Dim p As New List(Of Object)(Parametros(Filtro, "@cat", CInt(Val(If(Codigo_Categoria, 0))), "@lin", CInt(Val(If(Codigo_Linea, 0))), "@item", CInt(Val(If(IdItem, 0)))))
         sql &= EnCodigos("a.codigo_marca", "@mar", Codigo_Marca, p)
