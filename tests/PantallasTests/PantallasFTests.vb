@@ -252,7 +252,7 @@ Public Class PantallasFTests
         Using pantalla As New Obsolescencia
             pantalla.Show()
             Terminado(Ctl(pantalla, "hiloDatos"))
-            Dim fila = Tabla(pantalla, "gcPrincipal").Rows(0)
+            Dim fila = Tabla(pantalla, "gcPrincipal").Rows.Cast(Of DataRow).First(Function(r) Not IsDBNull(r("CATEGORIA")))   ' a product of a family: other tests make products without one
             Dim stock = New TelviZo.BusinessLogic.Kardex_BL().StockActual("R", fila("IDALMACEN")).Select("codigo_producto = '" & CStr(fila("CODIGO_PRODUCTO")) & "'")(0)("stock")
             Assert.Equal(CDec(stock), CDec(fila("STOCK_ACTUAL")))
             Assert.Equal(Ejecutar("SELECT categoria FROM producto WHERE codigo_producto = @c", "@c", fila("CODIGO_PRODUCTO")), fila("CATEGORIA"))
