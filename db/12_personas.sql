@@ -56,6 +56,8 @@ CREATE TABLE IF NOT EXISTS mb_demo.trabajador (
     saludobienvenida varchar(250), saludodespedida varchar(250), genero varchar(1), fecha_egreso timestamp, idauditoria int DEFAULT 0, usuariocreacion varchar(30),
     sucursal int, codigo_marca int, idsede int, maquinacreacion varchar(100), division varchar(100), gerencia varchar(100), flag_egreso varchar(1) DEFAULT 'N',
     PRIMARY KEY (idpersona, secuencia));
+-- The worker's Modalidad (Datos Complementarios del Trabajador, 352).
+ALTER TABLE mb_demo.trabajador ADD COLUMN IF NOT EXISTS idmodalidad int;
 
 CREATE TABLE IF NOT EXISTS mb_demo.personas_horarios (idpersona int NOT NULL, codigo_horario int NOT NULL, dni int, idauditoria int DEFAULT 0, PRIMARY KEY (idpersona, codigo_horario));
 
@@ -95,6 +97,9 @@ INSERT INTO mb_demo.sede (idsede, sede, idsucursal) VALUES (1, 'SEDE CENTRAL', 1
 SELECT setval(pg_get_serial_sequence('mb_demo.area', 'idarea'), 3), setval(pg_get_serial_sequence('mb_demo.cargo', 'idcargo'), 3),
        setval(pg_get_serial_sequence('mb_demo.division', 'iddivision'), 2), setval(pg_get_serial_sequence('mb_demo.gerencia', 'idgerencia'), 2),
        setval(pg_get_serial_sequence('mb_demo.modalidad', 'idmodalidad'), 2), setval(pg_get_serial_sequence('mb_demo.sede', 'idsede'), 1);
+-- The divisions that 352's dialog gives brands and stores (VENTAS, ADMINISTRATIVO) and a site (ADMINISTRATIVO).
+INSERT INTO mb_demo.division (division) SELECT x.division FROM (VALUES ('VENTAS'), ('ADMINISTRATIVO')) x(division)
+WHERE NOT EXISTS (SELECT 1 FROM mb_demo.division d WHERE d.division = x.division);
 
 INSERT INTO mb_demo.m_area_trabajo (area_trabajo, descripcion, abreviado) VALUES ('01', 'ADMINISTRACION', 'ADM'), ('02', 'LOGISTICA', 'LOG');
 INSERT INTO mb_demo.m_area_trabajo_jefe (area_trabajo, codigo_usuario) VALUES ('01', 'ADMIN'), ('02', 'ADMIN');

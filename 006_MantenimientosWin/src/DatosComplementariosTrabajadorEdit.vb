@@ -77,7 +77,7 @@ Public Class DatosComplementariosTrabajadorEdit
             gvTienda.BestFitColumns()
 
 
-            ' These combos hold only the text, so each entry's position stands for its id. Grabar
+            ' These combos hold only the text; a saved id is shown as the text of its row. Grabar
             ' maps a position back to an id through a list read in the same order.
             Dim ListaArea() As Object = (From d As DataRow In Area_BL.Listar_Todos("") Select s = d("AREA").ToString).ToArray
             Dim ListaCargo() As Object = (From d As DataRow In Cargo_BL.Listar_Todos("") Select s = d("CARGO").ToString).ToArray
@@ -158,11 +158,10 @@ Public Class DatosComplementariosTrabajadorEdit
             checkActivo.EditValue = BE.Flag_Egreso
 
 
-            ' The stored id is used as a 1-based position in the list. For example, IdArea 3
-            ' selects ListaArea(2).
-            cbArea.EditValue = ListaArea.GetValue(BE.IdArea - 1)
+            ' The stored id selects the text of its row (the lists come sorted by name).
+            cbArea.EditValue = (From d As DataRow In Area_BL.Listar_Todos("") Where d("IDAREA") = BE.IdArea Select s = d("AREA").ToString).FirstOrDefault
 
-            cbCargo.EditValue = ListaCargo.GetValue(BE.IdCargo - 1)
+            cbCargo.EditValue = (From d As DataRow In Cargo_BL.Listar_Todos("") Where d("IDCARGO") = BE.IdCargo Select s = d("CARGO").ToString).FirstOrDefault
 
             cbDivision.EditValue = BE.Division
 
@@ -170,17 +169,17 @@ Public Class DatosComplementariosTrabajadorEdit
 
             cbEstado.EditValue = ListaEstado.GetValue(CInt(BE.CodigoEstado) - 1)
 
-            cbEmpresa.EditValue = ListaEmpresa.GetValue(BE.IdEmpresa - 1)
+            cbEmpresa.EditValue = (From d As DataRow In Empresa_BL.Listar_Todos Where d("IDEMPRESA") = BE.IdEmpresa Select s = d("EMPRESA").ToString).FirstOrDefault
 
 
-            ' IdSede 0 means no site, so the combo is left empty and no position lookup is done.
+            ' IdSede 0 means no site, so the combo is left empty and no lookup is done.
             If BE.IdSede <> 0 Then
-                cbSede.EditValue = ListaSede.GetValue(BE.IdSede - 1)
+                cbSede.EditValue = (From d As DataRow In Sede_BL.Listar_Trabajador_Sede("") Where d("IDSEDE") = BE.IdSede Select s = d("SEDE").ToString).FirstOrDefault
             End If
 
 
             If BE.IdModalidad <> 0 Then
-                cbModalidad.EditValue = ListaModalidad.GetValue(BE.IdModalidad - 1)
+                cbModalidad.EditValue = (From d As DataRow In Modalidad_BL.Listar_Todos("") Where d("idmodalidad") = BE.IdModalidad Select s = d("modalidad").ToString).FirstOrDefault
             End If
 
             Select Case BE.Genero

@@ -184,6 +184,38 @@ Public Class PantallasGTests
         End Try
     End Sub
 
+    ''' <summary>Issue 224: a worker saved in Datos Complementarios del Trabajador (352) with an area, a brand and a store reopens with them
+    ''' (the area by its id, not by its place in the list sorted by name).</summary>
+    <Fact>
+    Public Sub DatosComplementariosTrabajadorEditReabreConSuAreaMarcaYLocal()
+        Dim id = CInt(Ejecutar("INSERT INTO persona (persona, tipo_identidad, numero_identidad) VALUES ('TRABAJADOR G', '02', '22400224') RETURNING idpersona"))
+        Ejecutar("INSERT INTO persona_tipo (idpersona, tipo) VALUES (@i, 3)", "@i", id)
+        Try
+            Using pantalla As New DatosComplementariosTrabajadorEdit With {.Id_Registro = id, .Secuencia = 0}
+                pantalla.Show()
+                For Each c In {"cbEstado", "cbGenero", "cbEmpresa", "cbGerencia", "cbCargo", "cbModalidad"}
+                    Ctl(pantalla, c).SelectedIndex = 0
+                Next
+                Ctl(pantalla, "cbDivision").EditValue = "VENTAS"
+                Ctl(pantalla, "cbArea").EditValue = "ALMACEN"
+                Ctl(pantalla, "dateFIngreso").EditValue = Today
+                DirectCast(Ctl(pantalla, "gcMarcas").DataSource, DataTable).Select("marca = 'TELVIZO'")(0)("ok") = True
+                DirectCast(Ctl(pantalla, "gcTienda").DataSource, DataTable).Select("local = 'TIENDA PRINCIPAL'")(0)("ok") = True
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Using pantalla As New DatosComplementariosTrabajadorEdit With {.Id_Registro = id, .Secuencia = 1}
+                pantalla.Show()
+                Assert.Equal("ALMACEN", Ctl(pantalla, "cbArea").EditValue)
+                Assert.True(DirectCast(Ctl(pantalla, "gcMarcas").DataSource, DataTable).Select("marca = 'TELVIZO'")(0)("ok"))
+                Assert.True(DirectCast(Ctl(pantalla, "gcTienda").DataSource, DataTable).Select("local = 'TIENDA PRINCIPAL'")(0)("ok"))
+            End Using
+        Finally
+            For Each t In {"marca_persona", "reposicion_local_persona", "trabajador", "persona_tipo", "persona"}
+                Ejecutar("DELETE FROM " & t & " WHERE idpersona = @i", "@i", id)
+            Next
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Transferencias_ParametroGrabaLaListaBlancaConSuSemana()
         Dim fecha = New Date(Now.Year, 1, 9)
