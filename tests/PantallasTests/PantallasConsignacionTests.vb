@@ -243,6 +243,51 @@ Public Class PantallasConsignacionTests
         End Try
     End Sub
 
+    ''' <summary>Control de Muestras (274, its menu row): a consignment of 3 and its return of 1 made with Genera Devolución in Liquidación de
+    ''' Consignaciones (25); Ver Detalle on the product's row, customer and warehouse entered, Actualizar lists both with no Error, the exit
+    ''' and then the return, the customer holding 1 less after it (SALDO).</summary>
+    <Fact>
+    Public Sub Control_de_muestras_detalla_la_consignacion_y_su_devolucion()
+        Dim consignacion = ConsignacionDeTresCajas(), devolucion = 0
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
+                Enfocar(vista, consignacion)
+                MarcarEnfocada(liquidacion)
+                vista.SetFocusedRowCellValue("por_devolver", 1D)
+                Confirmando(Sub() Ctl(liquidacion, "btnDevolucion").PerformClick())
+                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
+                devolucion = CInt(Ejecutar("SELECT MAX(idkardex) FROM kardex WHERE codigo_documento = '007' AND idpersona = 15 AND flag_consignacion = 'S'"))
+                Dim muestras As ControlMuestras = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "ControlMuestras"))
+                Ctl(muestras, "busCliente").Codigo = "15"
+                Ctl(muestras, "cbAlmacen").EditValue = "1"
+                Ctl(muestras, "btnActualizar").PerformClick()
+                Terminado(Ctl(muestras, "hiloDatos"))
+                Dim lista = DirectCast(Ctl(muestras, "gcPrincipal").DataSource, DataTable)
+                Ctl(muestras, "gvPrincipal").FocusedRowHandle = lista.Rows.IndexOf(lista.Select("CODIGO_PRODUCTO = '6000100001'")(0))
+                Ctl(muestras, "btnEditar").PerformClick()
+                Using detalle = Application.OpenForms.OfType(Of ControlMuestrasEdit).Last()
+                    Ctl(detalle, "busCliente").Codigo = "15"
+                    Ctl(detalle, "cbAlmacen").EditValue = "1"
+                    Dim antes = Errores()
+                    Ctl(detalle, "btnActualizar").PerformClick()
+                    Terminado(Ctl(detalle, "hiloDatos"))
+                    Assert.Empty(Errores().Except(antes))
+                    Dim filas = DirectCast(Ctl(detalle, "gcPrincipal").DataSource, DataTable)
+                    Dim salida = filas.Select("IDKARDEX = " & consignacion).Single(), ingreso = filas.Select("IDKARDEX = " & devolucion).Single()
+                    Assert.Equal(3D, CDec(salida("CANTIDAD_SALIDA")))
+                    Assert.Equal(1D, CDec(ingreso("CANTIDAD_INGRESO")))
+                    Assert.True(CLng(ingreso("ID")) > CLng(salida("ID")))
+                    Assert.Equal(CDec(salida("SALDO")) - 1D, CDec(ingreso("SALDO")))
+                End Using
+            End Using
+        Finally
+            Kardex_BL.Anula(devolucion, 0)
+            Kardex_BL.Anula(consignacion, 0)
+        End Try
+    End Sub
+
     ''' <summary>A saved consignment opened from Partes de Salida (36, its menu row): Generar Guías makes its 005 guide, whose series-number its line
     ''' shows as N° Guía, and leaves the warehouse's balance as it was; Generar Guías again makes none; its row clicked in 36 lists that guide under Guías.</summary>
     <Fact>
