@@ -123,7 +123,7 @@ Public Class TranAcuerdoProveedor_edit
             tb.Columns.Add(colNombreProducto)
 
             Dim colCodUnimed As DataColumn = New DataColumn
-            colCodUnimed.DataType = Type.GetType("System.Int32")
+            colCodUnimed.DataType = Type.GetType("System.String")
             colCodUnimed.AllowDBNull = False
             colCodUnimed.Caption = "codigo_unimed"
             colCodUnimed.ColumnName = "codigo_unimed"

@@ -9,8 +9,8 @@ Public Class AcuerdoProveedor_BL
     End Function
 
     Public Shared Function traerAcuerdoDetalle(ByVal Id As Object) As DataTable
-        Return Datos.Tabla("SELECT d.idacuerdo, d.codigo_producto, d.producto, d.codigo_unimed, d.codigo_unimed AS unidad_medida, d.importe, d.let_time, d.porc_descuento " &
-                           "FROM acuerdo_proveedor_detalle d WHERE d.idacuerdo = @id ORDER BY d.codigo_producto", "@id", FilasCompras.Id(Id))
+        Return Datos.Tabla("SELECT d.idacuerdo, d.codigo_producto, d.producto, d.codigo_unimed, u.unidad_medida, d.importe, d.let_time, d.porc_descuento " &
+                           "FROM acuerdo_proveedor_detalle d LEFT JOIN unidad_medida u ON u.codigo_unimed = d.codigo_unimed WHERE d.idacuerdo = @id ORDER BY d.codigo_producto", "@id", FilasCompras.Id(Id))
     End Function
 
     ''' <summary>The agreements in force (not annulled, not expired) that hold the product (IdAcuerdo, Codigo_producto).</summary>

@@ -82,7 +82,7 @@ Public Class DocumentoVenta_BL
         "@Tipo_Cambio_Venta, @ticket, @usuario, @maquina, @IdAuditoria)"
 
     ''' <summary>Registers a sale of the register: takes the next number of the document's series on the register (BE.Codigo_Banco /
-    ''' Cuenta_Banco; a manual document keeps the number it brings), stores header, lines, discounts, payment forms and instalments,
+    ''' Cuenta_Banco; a manual document, or an imported one (Numerado), keeps the number it brings), stores header, lines, discounts, payment forms and instalments,
     ''' applies the vouchers paid with, moves the gift cards used, records the cash taken (BE_Mov, a Movimiento_Cuenta_Banco_BE) in the register's account, sells the gift card of BEGiftPos, issues the vouchers won (BEVale),
     ''' moves the loyalty points (Puntos), keeps the survey's answer and closes the collection ticket, all in one transaction; then the stock exit (BE_Kardex).
     ''' Returns the new idtransaccion, 0 when the document has no series.</summary>
@@ -92,10 +92,10 @@ Public Class DocumentoVenta_BL
                                           Optional ByVal BEVale As ValesConsumo_BE = Nothing, Optional ByVal Puntos As Puntos_Chic_BE = Nothing,
                                           Optional ByVal IdEncuesta As Integer = 0, Optional ByVal IdPregunta As Integer = 0, Optional ByVal IdPe As Integer = 0,
                                           Optional ByVal Respuesta As String = Nothing, Optional ByVal IdTransaccionOrigen As Integer = 0, Optional ByVal IdTicket As Integer = 0,
-                                          Optional ByVal NroTrx As Integer = 0, Optional ByVal NroCaja As Integer = 0) As Integer
+                                          Optional ByVal NroTrx As Integer = 0, Optional ByVal NroCaja As Integer = 0, Optional ByVal Numerado As Boolean = False) As Integer
         Dim id As Integer
         Using l As New Datos.Lote()
-            If Not Numerar(l, BE) Then Return 0
+            If Not Numerar(l, BE, Numerado) Then Return 0
             BE.IdAuditoria = l.Auditar(BE.IdAuditoria, "CREACION")
             id = l.Insertar(InsertarCabecera, Datos.DeBE(BE, "@empresa", If(Datos.IdEmpresa() = 0, 1, Datos.IdEmpresa()), "@sucursal", If(BE.Codigo_punto_emision > 0, BE.Codigo_punto_emision, Datos.IdSucursal()),
                                                       "@almacen", Val(ConfigurationManager.AppSettings("idalmacen")), "@ticket", IdTicket, "@usuario", Datos.Usuario(), "@maquina", Environment.MachineName))
@@ -186,7 +186,7 @@ Public Class DocumentoVenta_BL
     Public Shared Function NuevoComercialMF(ByVal BE As DocumentoVenta_BE, ByVal BE_Kardex As Kardex_BE, ByVal BE_Mov As Object, ByVal BE_Cuotas As List(Of Movimiento_Caja_Venta_Cuotas_BE),
                                             ByVal BEGiftPos As Gift_Pos_BE, ByVal EnvioCentral As Boolean) As String
         Try
-            If NuevoComercial(BE, BE_Kardex, BE_Mov, BE_Cuotas, BEGiftPos) = 0 Then Return "No existe la serie del documento " & BE.Codigo_Documento
+            If NuevoComercial(BE, BE_Kardex, BE_Mov, BE_Cuotas, BEGiftPos, Numerado:=True) = 0 Then Return "No existe la serie del documento " & BE.Codigo_Documento
             Return ""
         Catch ex As Exception
             Return ex.Message
@@ -347,15 +347,15 @@ Public Class DocumentoVenta_BL
     ' ---- shared with the other sales classes
 
     ''' <summary>Sets the document's series and next number from documento_serie (the register's series first) and moves the series on;
-    ''' False when the document has no series. A manual document that brings its number keeps it.</summary>
-    Friend Shared Function Numerar(l As Datos.Lote, BE As Documento_Caja_BE) As Boolean
+    ''' False when the document has no series. A manual document that brings its number keeps it, as does an imported one (Numerado).</summary>
+    Friend Shared Function Numerar(l As Datos.Lote, BE As Documento_Caja_BE, Optional Numerado As Boolean = False) As Boolean
         ' the quick sale's pre-printed document brings its number as DocManual gives it, series-number ("001-125"; the manual credit note
         ' has it split already): the series moves on to it, as DocManual proposes the series' next number
         Dim partes = If(BE.Documento, "").Split("-"c)
         If BE.Flag_pos_manual = "S" AndAlso BE.Numero_Documento = 0 AndAlso partes.Length = 2 AndAlso IsNumeric(partes(0)) AndAlso IsNumeric(partes(1)) Then
             BE.Numero_Serie = CInt(partes(0)) : BE.Numero_Documento = CInt(partes(1))
         End If
-        If BE.Flag_pos_manual = "S" AndAlso BE.Numero_Documento > 0 Then
+        If (BE.Flag_pos_manual = "S" OrElse Numerado) AndAlso BE.Numero_Documento > 0 Then
             Documento_Serie_BL.Avanzar(l, BE.Codigo_Documento, BE.Numero_Serie, BE.Numero_Documento)
             If String.IsNullOrEmpty(BE.Documento) Then BE.Documento = Format(BE.Numero_Serie, "000") & "-" & Format(BE.Numero_Documento, "00000000")
             Return True

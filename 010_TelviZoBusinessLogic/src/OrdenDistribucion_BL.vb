@@ -34,7 +34,7 @@ Public Class OrdenDistribucion_BL
     ''' <summary>The guides (kardex) loaded on the order.</summary>
     Public Shared Function obtenerDetalle(ByVal Iddistribucion As Object) As DataTable
         Return Datos.Tabla("SELECT k.idkardex, k.codigo_documento, d.documento AS tipo_documento, CAST(k.numero_serie AS varchar(5)) || '-' || CAST(k.numero_documento AS varchar(10)) AS numero_documento, " &
-                           "k.fecha AS fecha_emision, COALESCE(k.nombre, p.persona) AS nombre, k.idpersona, k.codigo_estado FROM kardex k LEFT JOIN documento d ON d.codigo_documento = k.codigo_documento " &
+                           "k.fecha AS fecha_emision, COALESCE(NULLIF(k.nombre, ''), p.persona) AS nombre, k.idpersona, k.codigo_estado FROM kardex k LEFT JOIN documento d ON d.codigo_documento = k.codigo_documento " &
                            "LEFT JOIN persona p ON p.idpersona = k.idpersona WHERE k.iddistribucion = @id AND k.codigo_estado <> '05' ORDER BY k.idkardex", "@id", CInt(Val(If(Iddistribucion, 0))))
     End Function
 

@@ -13,7 +13,7 @@ Public Class PromocionesCruzadas_BL
 
     ''' <summary>The promotions whose time overlaps the dates (either may be empty), with the given SQL filter.</summary>
     Public Function traerTodos(ByVal FechaInicio As Object, ByVal FechaFin As Object, ByVal Filtro As Object) As DataTable
-        Return Datos.Tabla(Columnas & ", (SELECT SUM(s.consumo_actual) FROM promocion_cruzada_sucursal s WHERE s.idpromocion_cruzada = p.idpromocion_cruzada) AS consumo_actual " &
+        Return Datos.Tabla(Columnas & ", COALESCE((SELECT SUM(s.consumo_actual) FROM promocion_cruzada_sucursal s WHERE s.idpromocion_cruzada = p.idpromocion_cruzada), 0) AS consumo_actual " &
                            "FROM promocion_cruzada p WHERE (CAST(@ini AS timestamp) IS NULL OR p.fecha_fin >= @ini) AND (CAST(@fin AS timestamp) IS NULL OR p.fecha_inicio < @fin)" & Datos.Filtro(Filtro) &
                            " ORDER BY p.idpromocion_cruzada DESC", "@ini", Fecha(FechaInicio, 0), "@fin", Fecha(FechaFin, 1))
     End Function
@@ -41,7 +41,7 @@ Public Class PromocionesCruzadas_BL
             "vigencia_inicio = @vigencia_inicio, vigencia_fin = @vigencia_fin, importe_minimo = @importe_minimo, flag_stock_max = @flag_stock_max, stock_max = @stock_max, " &
             "flag_entre_empresas = @entre, flag_genera_vale = @vale, importe_vale = @importe_vale, porc_vale = @porc_vale, cliente_opciones = @cliente_opciones, idmotivo_vale = @idmotivo_vale"
         Using l As New Datos.Lote()
-            Dim p As Object() = {"@entre", Bandera(BE.flag_entre_empresas), "@vale", Bandera(BE.flag_genera_vale), "@condiciones", If(BE.condiciones, "")}
+            Dim p As Object() = {"@entre", Bandera(BE.flag_entre_empresas), "@vale", Bandera(BE.flag_genera_vale), "@condiciones", If(BE.condiciones, ""), "@nom_promocion", If(BE.nom_promocion, ""), "@titulo", If(BE.titulo, "")}
             If Nuevo Then
                 BE.idpromocion_cruzada = l.Insertar("INSERT INTO promocion_cruzada (idauditoria) VALUES (@aud)", "@aud", l.Auditar(0, "CREACION"))
             Else
