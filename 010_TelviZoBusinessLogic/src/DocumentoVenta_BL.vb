@@ -174,10 +174,13 @@ Public Class DocumentoVenta_BL
             BE_Kardex.Numero_Documento = 0
             Dim idk = Kardex_BL.Nuevo(BE_Kardex, Nothing, Nothing, Nothing, Nothing)
             If idk > 0 Then Datos.Ejecutar("UPDATE kardex SET idtransaccion = @id WHERE idkardex = @k", "@id", id, "@k", idk)
-            ' a sale's exit leaves at its warehouse's dollar average, as Documento_Transaccion_BL.Nuevo's does (the picker's costo_unitario_md averages every
-            ' warehouse: it stays where the warehouse has no entry of the product); a credit note's return keeps the dollar cost its sale's exit left at
-            If idk > 0 AndAlso BE_Kardex.Tipo_movimiento = "S" Then Datos.Ejecutar("UPDATE detalle_kardex SET costo_movimientod = COALESCE(cantidad * (SELECT " &
-                Kardex_BL.Promedio("d.costo_movimientod", "detalle_kardex.codigo_producto", "k.idalmacen = @a") & "), costo_movimientod) WHERE idkardex = @k", "@k", idk, "@a", BE_Kardex.IdAlmacen)
+            ' a sale's exit leaves at its warehouse's average, in soles and in dollars, as Documento_Transaccion_BL.Nuevo's does (the picker's costo_unitario
+            ' averages every warehouse); a credit note's return at the cost its sale's exit left at
+            If idk > 0 Then
+                For Each col In {"costo_movimiento", "costo_movimientod"}
+                    Datos.Ejecutar(Kardex_BL.Recostar(col), "@k", idk, "@ref", BE.Idtransaccion_referencia, "@a", BE_Kardex.IdAlmacen)
+                Next
+            End If
         End If
         Return id
     End Function

@@ -211,13 +211,12 @@ Public Class Documento_Transaccion_BL
             ' move at the unit cost of the document's lines, as the quick sale's exit does.
             Datos.Ejecutar("UPDATE detalle_kardex SET cantidad_facturada = cantidad, costo_movimiento = COALESCE(cantidad * (SELECT MAX(x.costo_unitario) FROM detalle_documento x " &
                            "WHERE x.idtransaccion = @id AND x.codigo_producto = detalle_kardex.codigo_producto), costo_movimiento) WHERE idkardex = @k", "@k", BE.IdKardex, "@id", BE.IdTransaccion)
-            ' Their dollar cost is the warehouse's dollar average (its entries'), as a consignment's and a transfer's lines take it, whatever the document's rate,
-            ' or, in a warehouse with no entry of the product, its dollar average over all warehouses, as its cost in soles;
-            ' a credit note's return the dollar cost its invoice's exit took the goods out at.
-            Datos.Ejecutar("UPDATE detalle_kardex SET costo_movimientod = COALESCE(cantidad * (SELECT MAX(o.costo_movimientod / NULLIF(o.cantidad, 0)) FROM cabecera_documento r " &
-                           "JOIN detalle_kardex o ON o.idkardex = r.idkardex WHERE r.idtransaccion = @ref AND o.codigo_producto = detalle_kardex.codigo_producto), cantidad * (SELECT " &
-                           Kardex_BL.Promedio("d.costo_movimientod", "detalle_kardex.codigo_producto", "k.idalmacen = @a") & "), cantidad * (SELECT " &
-                           Kardex_BL.Promedio("d.costo_movimientod", "detalle_kardex.codigo_producto", "1 = 1") & "), costo_movimientod) WHERE idkardex = @k", "@k", BE.IdKardex, "@ref", BE.IdTransaccion_Origen, "@a", BE_Kardex.IdAlmacen)
+            ' Then, in soles and in dollars, an exit leaves at its warehouse's average (its entries'), as a consignment's and a transfer's lines take it, whatever
+            ' the document's rate, or, in a warehouse with no entry of the product, at its average over all warehouses; a credit note's return at the cost its
+            ' invoice's exit took the goods out at.
+            For Each col In {"costo_movimiento", "costo_movimientod"}
+                Datos.Ejecutar(Kardex_BL.Recostar(col), "@k", BE.IdKardex, "@ref", BE.IdTransaccion_Origen, "@a", BE_Kardex.IdAlmacen)
+            Next
             ' A consignment's automatic return (idkardex_consignacion), saved before the sale without cost, comes back at the unit cost its consignment's lines
             ' (the sale's lines' idkardex) went out at, in soles and in dollars, as Liquidación de Consignaciones' return does.
             If BE_Kardex.Idkardex_consignacion > 0 Then

@@ -73,6 +73,14 @@ Public Class Kardex_BL
         Return "SUM(" & col & ") / NULLIF(SUM(d.cantidad), 0) " & Movs & " AND k.tipo_movimiento = 'E' AND d.codigo_producto = " & Producto & " AND " & Almacen & " AND " & col & " > 0"
     End Function
 
+    ''' <summary>SQL that re-costs in col (costo_movimiento, in dollars costo_movimientod) the lines of a sale's kardex (@k): a credit note's return at the unit cost
+    ''' its sale's (@ref) exit left at, an exit at its warehouse's (@a) average, or at the average over all warehouses where that one holds no entry of the product.</summary>
+    Friend Shared Function Recostar(col As String) As String
+        Return "UPDATE detalle_kardex SET " & col & " = COALESCE(cantidad * (SELECT MAX(o." & col & " / NULLIF(o.cantidad, 0)) FROM kardex r JOIN detalle_kardex o ON o.idkardex = r.idkardex " &
+            "WHERE r.idtransaccion = @ref AND r.tipo_movimiento = 'S' AND o.codigo_producto = detalle_kardex.codigo_producto), cantidad * (SELECT " & Promedio("d." & col, "detalle_kardex.codigo_producto", "k.idalmacen = @a") &
+            "), cantidad * (SELECT " & Promedio("d." & col, "detalle_kardex.codigo_producto", "1 = 1") & "), " & col & ") WHERE idkardex = @k"
+    End Function
+
     Public Shared Function Listar_Todos_Detalles(ByVal IdKardex As Object, ByVal IdAlmacen As Object) As DataTable
         Return Datos.Tabla(Detalle & " AND d.idkardex = @id AND (@a = 0 OR k.idalmacen = @a) ORDER BY d.secuencia", "@id", Id(IdKardex), "@a", Id(IdAlmacen))
     End Function

@@ -697,6 +697,31 @@ Public Class PantallasPuntoVentaTests
         End Try
     End Sub
 
+    ''' <summary>A quick sale from the register's warehouse (1), which received its product at S/ 45.00 while another warehouse received it at S/ 30.00,
+    ''' takes it out at S/ 45.00, its warehouse's average, as in dollars (it left at the picker's S/ 37.50, the average over both warehouses).</summary>
+    <Fact>
+    Public Sub Venta_rapida_sale_al_costo_promedio_de_su_almacen()
+        Dim producto = "PA" & (Now.Ticks Mod 100000000).ToString
+        Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_categoria, codigo_linea, precio, codigo_estado, codigo_barras) " &
+                 "VALUES (@c, 'PRODUCTO DOS ALMACENES', '01', 1, 1, 50, '01', @c)", "@c", producto)
+        For Each entrada In {New Decimal() {2, 600}, New Decimal() {1, 900}}
+            TelviZo.BusinessLogic.Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = CInt(entrada(0)), .IdMovimiento = 1, .Codigo_Documento = "007", .Fecha = Now.AddMinutes(-1),
+                .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = producto, .Cantidad = 20, .Costo_Movimiento = entrada(1)}})}, Nothing, Nothing, Nothing, Nothing)
+        Next
+        Dim referencia = "PA" & Now.Ticks.ToString
+        ConfigurationManager.AppSettings.Set("idalmacen", "1")
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Ctl(pantalla, "busGeneral").Codigo = producto
+            GetType(VentaRapidaRetail).GetField("Codigo_Documento", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(pantalla, "068")
+            Ctl(pantalla, "txtoc").EditValue = referencia
+            pantalla.Grabar_Documento_Venta(False)
+        End Using
+        Assert.Equal(45D, CDec(Ejecutar("SELECT d.costo_movimiento FROM detalle_kardex d JOIN kardex k ON k.idkardex = d.idkardex JOIN cabecera_documento c ON c.idtransaccion = k.idtransaccion " &
+                                        "WHERE c.referencia = @r", "@r", referencia)))
+    End Sub
+
     ''' <summary>A saved quick sale of two lines opens again in its edit screens (VentaRapidaRetailEditLocal as menu row 95 opens it,
     ''' VentaRapidaRetailEdit as Contabilizar Ventas does) with its lines, total and cash box, and its credit note's ticket gives the sale's
     ''' date as Fecha Ref: the header gave no documento_Ref_fecha, so Cargar stopped before the lines, and the cash box showed no name.</summary>
