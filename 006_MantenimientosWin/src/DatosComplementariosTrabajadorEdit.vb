@@ -79,18 +79,19 @@ Public Class DatosComplementariosTrabajadorEdit
 
             ' These combos hold only the text; a saved id is shown as the text of its row. Grabar
             ' maps a position back to an id through a list read in the same order.
-            Dim ListaArea() As Object = (From d As DataRow In Area_BL.Listar_Todos("") Select s = d("AREA").ToString).ToArray
-            Dim ListaCargo() As Object = (From d As DataRow In Cargo_BL.Listar_Todos("") Select s = d("CARGO").ToString).ToArray
+            Dim Areas = Area_BL.Listar_Todos(""), Cargos = Cargo_BL.Listar_Todos(""), Empresas = Empresa_BL.Listar_Todos, Sedes = Sede_BL.Listar_Trabajador_Sede(""), Modalidades = Modalidad_BL.Listar_Todos("")
+            Dim ListaArea() As Object = (From d As DataRow In Areas Select s = d("AREA").ToString).ToArray
+            Dim ListaCargo() As Object = (From d As DataRow In Cargos Select s = d("CARGO").ToString).ToArray
             Dim ListaDivision() As Object = (From d As DataRow In Division_BL.Listar_Todos("") Select s = d("DIVISION").ToString).ToArray
             Dim ListaGerencia() As Object = (From d As DataRow In Gerencia_BL.Listar_Todos("") Select s = d("GERENCIA").ToString).ToArray
 
-            Dim ListaEmpresa() As Object = (From d As DataRow In Empresa_BL.Listar_Todos Select s = d("EMPRESA").ToString).ToArray
+            Dim ListaEmpresa() As Object = (From d As DataRow In Empresas Select s = d("EMPRESA").ToString).ToArray
             Dim ListaEstado() As Object = (From d As DataRow In Estado_BL.Listar_Activo_E_Inactivo Select s = d("ESTADO").ToString).ToArray
 
 
-            Dim ListaSede() As Object = (From d As DataRow In Sede_BL.Listar_Trabajador_Sede("") Select s = d("SEDE").ToString).ToArray
+            Dim ListaSede() As Object = (From d As DataRow In Sedes Select s = d("SEDE").ToString).ToArray
 
-            Dim ListaModalidad() As Object = (From d As DataRow In Modalidad_BL.Listar_Todos("") Select s = d("modalidad").ToString).ToArray
+            Dim ListaModalidad() As Object = (From d As DataRow In Modalidades Select s = d("modalidad").ToString).ToArray
 
 
             BEP = Persona_BL.Obtener(Id_Registro)
@@ -159,9 +160,10 @@ Public Class DatosComplementariosTrabajadorEdit
 
 
             ' The stored id selects the text of its row (the lists come sorted by name).
-            cbArea.EditValue = (From d As DataRow In Area_BL.Listar_Todos("") Where d("IDAREA") = BE.IdArea Select s = d("AREA").ToString).FirstOrDefault
+            Dim Texto = Function(t As DataTable, col As String, id As Integer) (From d As DataRow In t Where d("ID" & col) = id Select s = d(col).ToString).FirstOrDefault
+            cbArea.EditValue = Texto(Areas, "AREA", BE.IdArea)
 
-            cbCargo.EditValue = (From d As DataRow In Cargo_BL.Listar_Todos("") Where d("IDCARGO") = BE.IdCargo Select s = d("CARGO").ToString).FirstOrDefault
+            cbCargo.EditValue = Texto(Cargos, "CARGO", BE.IdCargo)
 
             cbDivision.EditValue = BE.Division
 
@@ -169,17 +171,17 @@ Public Class DatosComplementariosTrabajadorEdit
 
             cbEstado.EditValue = ListaEstado.GetValue(CInt(BE.CodigoEstado) - 1)
 
-            cbEmpresa.EditValue = (From d As DataRow In Empresa_BL.Listar_Todos Where d("IDEMPRESA") = BE.IdEmpresa Select s = d("EMPRESA").ToString).FirstOrDefault
+            cbEmpresa.EditValue = Texto(Empresas, "EMPRESA", BE.IdEmpresa)
 
 
             ' IdSede 0 means no site, so the combo is left empty and no lookup is done.
             If BE.IdSede <> 0 Then
-                cbSede.EditValue = (From d As DataRow In Sede_BL.Listar_Trabajador_Sede("") Where d("IDSEDE") = BE.IdSede Select s = d("SEDE").ToString).FirstOrDefault
+                cbSede.EditValue = Texto(Sedes, "SEDE", BE.IdSede)
             End If
 
 
             If BE.IdModalidad <> 0 Then
-                cbModalidad.EditValue = (From d As DataRow In Modalidad_BL.Listar_Todos("") Where d("idmodalidad") = BE.IdModalidad Select s = d("modalidad").ToString).FirstOrDefault
+                cbModalidad.EditValue = Texto(Modalidades, "modalidad", BE.IdModalidad)
             End If
 
             Select Case BE.Genero

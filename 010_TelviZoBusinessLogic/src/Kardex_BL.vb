@@ -567,15 +567,9 @@ Public Class Kardex_BL
     ''' <summary>Samples of a customer in the dates, one row per product: what went out to it (consignment exits) and came back (consignment
     ''' entries, its returns), with the product's price, brand, season and stock in the warehouse.</summary>
     Public Shared Function Listar_Muestra(ByVal IdPersona As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal IdAlmacen As Object) As DataTable
-        Return Datos.Tabla("SELECT d.codigo_producto AS ""CODIGO_PRODUCTO"", p.producto AS ""PRODUCTO"", p.precio AS ""PV_MAYORISTA"", (SELECT COALESCE(SUM(CASE WHEN sk.tipo_movimiento = 'S' " &
-                           "THEN -sd.cantidad ELSE sd.cantidad END), 0) FROM kardex sk JOIN detalle_kardex sd ON sd.idkardex = sk.idkardex WHERE sk.codigo_estado <> '05' " &
-                           "AND sd.codigo_producto = d.codigo_producto AND (@a = 0 OR sk.idalmacen = @a)) AS ""STOCK_MAYORISTA"", " &
-                           "SUM(CASE WHEN a.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END) AS ""CANTIDAD_INGRESO"", SUM(CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END) AS ""CANTIDAD_SALIDA"", " &
-                           "m.marca AS ""MARCA"", t.temporada AS ""TEMPORADA"" FROM kardex a JOIN detalle_kardex d ON d.idkardex = a.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
-                           "LEFT JOIN marca m ON m.codigo_marca = p.codigo_marca LEFT JOIN temporada t ON t.codigotemporada = p.codigotemporada " &
-                           "WHERE a.flag_consignacion = 'S' AND a.codigo_estado <> '05' AND (@p = 0 OR a.idpersona = @p) AND (@a = 0 OR a.idalmacen = @a) " &
-                           "AND a.fecha >= @d AND a.fecha < @h GROUP BY d.codigo_producto, p.producto, p.precio, m.marca, t.temporada ORDER BY p.producto", "@p", Id(IdPersona), "@a", Id(IdAlmacen),
-                           "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
+        Return Muestras("d.codigo_producto AS ""CODIGO_PRODUCTO"", p.producto AS ""PRODUCTO"", p.precio AS ""PV_MAYORISTA"", " & StockMuestra("(@a = 0 OR sk.idalmacen = @a)") & ", " &
+                        "SUM(CASE WHEN a.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END) AS ""CANTIDAD_INGRESO"", SUM(CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END) AS ""CANTIDAD_SALIDA"", " &
+                        "m.marca AS ""MARCA"", t.temporada AS ""TEMPORADA""", "GROUP BY d.codigo_producto, p.producto, p.precio, m.marca, t.temporada ORDER BY p.producto", IdPersona, Desde, Hasta, IdAlmacen)
     End Function
 
     ''' <summary>The samples' ledger of a customer in the dates (Ver Detalle of Control de Muestras): one row per line of its consignment exits and
@@ -583,20 +577,30 @@ Public Class Kardex_BL
     ''' total for the product, what the customer holds after the row.</summary>
     Public Shared Function Detalle_Muestra(ByVal IdPersona As Object, ByVal Desde As Object, ByVal Hasta As Object, ByVal IdAlmacen As Object) As DataTable
         Const Muestra As String = "CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad ELSE -d.cantidad END"
-        Return Datos.Tabla("SELECT ROW_NUMBER() OVER (ORDER BY a.fecha, a.idkardex, d.secuencia) AS ""ID"", a.idkardex AS ""IDKARDEX"", a.idtransaccion AS ""IDTRANSACCION"", " &
-                           "a.codigo_documento AS ""CODIGO_DOCUMENTO"", a.fecha AS ""FECHA"", t.temporada AS ""TEMPORADA"", m.marca AS ""MARCA"", " &
-                           "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS ""NRO_DOCUMENTO"", a.idalmacen AS ""IDALMACEN"", al.almacen AS ""ALMACEN"", " &
-                           "a.idmovimiento AS ""IDMOVIMIENTO"", mv.movimiento_almacen AS ""MOVIMIENTO_ALMACEN"", d.codigo_producto AS ""CODIGO_PRODUCTO"", " &
-                           "CASE WHEN a.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS ""CANTIDAD_INGRESO"", CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS ""CANTIDAD_SALIDA"", " &
-                           "SUM(" & Muestra & ") OVER (PARTITION BY d.codigo_producto ORDER BY a.fecha, a.idkardex, d.secuencia) AS ""SALDO"", d.costo_movimiento AS ""COSTO_VENTA"", " &
-                           "p.producto AS ""PRODUCTO"", CAST(CURRENT_DATE - CAST(a.fecha AS date) AS int) AS ""ANTIGUEDAD"", p.precio AS ""PV_MAYORISTA"", (SELECT COALESCE(SUM(CASE WHEN sk.tipo_movimiento = 'S' " &
-                           "THEN -sd.cantidad ELSE sd.cantidad END), 0) FROM kardex sk JOIN detalle_kardex sd ON sd.idkardex = sk.idkardex WHERE sk.codigo_estado <> '05' " &
-                           "AND sd.codigo_producto = d.codigo_producto AND sk.idalmacen = a.idalmacen) AS ""STOCK_MAYORISTA"", " & Muestra & " AS ""COLUMNORDER"" " &
-                           "FROM kardex a JOIN detalle_kardex d ON d.idkardex = a.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
+        Return Muestras("ROW_NUMBER() OVER (ORDER BY a.fecha, a.idkardex, d.secuencia) AS ""ID"", a.idkardex AS ""IDKARDEX"", a.idtransaccion AS ""IDTRANSACCION"", " &
+                        "a.codigo_documento AS ""CODIGO_DOCUMENTO"", a.fecha AS ""FECHA"", t.temporada AS ""TEMPORADA"", m.marca AS ""MARCA"", " &
+                        "CAST(a.numero_serie AS varchar(10)) || '-' || CAST(a.numero_documento AS varchar(20)) AS ""NRO_DOCUMENTO"", a.idalmacen AS ""IDALMACEN"", al.almacen AS ""ALMACEN"", " &
+                        "a.idmovimiento AS ""IDMOVIMIENTO"", mv.movimiento_almacen AS ""MOVIMIENTO_ALMACEN"", d.codigo_producto AS ""CODIGO_PRODUCTO"", " &
+                        "CASE WHEN a.tipo_movimiento = 'E' THEN d.cantidad ELSE 0 END AS ""CANTIDAD_INGRESO"", CASE WHEN a.tipo_movimiento = 'S' THEN d.cantidad ELSE 0 END AS ""CANTIDAD_SALIDA"", " &
+                        "SUM(" & Muestra & ") OVER (PARTITION BY d.codigo_producto ORDER BY a.fecha, a.idkardex, d.secuencia) AS ""SALDO"", d.costo_movimiento AS ""COSTO_VENTA"", " &
+                        "p.producto AS ""PRODUCTO"", CAST(CURRENT_DATE - CAST(a.fecha AS date) AS int) AS ""ANTIGUEDAD"", p.precio AS ""PV_MAYORISTA"", " &
+                        StockMuestra("sk.idalmacen = a.idalmacen") & ", " & Muestra & " AS ""COLUMNORDER""", "ORDER BY a.fecha, a.idkardex, d.secuencia", IdPersona, Desde, Hasta, IdAlmacen)
+    End Function
+
+    ''' <summary>The consignment lines (a kardex, d its lines, p product, m brand, t season, al warehouse, mv movement) of the customer in the warehouse and
+    ''' dates: Columnas after SELECT, Resto after the filter.</summary>
+    Private Shared Function Muestras(Columnas As String, Resto As String, IdPersona As Object, Desde As Object, Hasta As Object, IdAlmacen As Object) As DataTable
+        Return Datos.Tabla("SELECT " & Columnas & " FROM kardex a JOIN detalle_kardex d ON d.idkardex = a.idkardex LEFT JOIN producto p ON p.codigo_producto = d.codigo_producto " &
                            "LEFT JOIN marca m ON m.codigo_marca = p.codigo_marca LEFT JOIN temporada t ON t.codigotemporada = p.codigotemporada LEFT JOIN almacen al ON al.idalmacen = a.idalmacen " &
                            "LEFT JOIN almacen_movimiento mv ON mv.idmovimiento = a.idmovimiento WHERE a.flag_consignacion = 'S' AND a.codigo_estado <> '05' AND (@p = 0 OR a.idpersona = @p) " &
-                           "AND (@a = 0 OR a.idalmacen = @a) AND a.fecha >= @d AND a.fecha < @h ORDER BY a.fecha, a.idkardex, d.secuencia", "@p", Id(IdPersona), "@a", Id(IdAlmacen),
+                           "AND (@a = 0 OR a.idalmacen = @a) AND a.fecha >= @d AND a.fecha < @h " & Resto, "@p", Id(IdPersona), "@a", Id(IdAlmacen),
                            "@d", Fecha(Desde, New Date(1900, 1, 1)).Date, "@h", Fecha(Hasta, New Date(2999, 1, 1)).Date.AddDays(1))
+    End Function
+
+    ''' <summary>The line's product's stock in the warehouses Almacen (SQL over sk) as STOCK_MAYORISTA, for Muestras.</summary>
+    Private Shared Function StockMuestra(Almacen As String) As String
+        Return "(SELECT COALESCE(SUM(CASE WHEN sk.tipo_movimiento = 'S' THEN -sd.cantidad ELSE sd.cantidad END), 0) FROM kardex sk JOIN detalle_kardex sd ON sd.idkardex = sk.idkardex " &
+               "WHERE sk.codigo_estado <> '05' AND sd.codigo_producto = d.codigo_producto AND " & Almacen & ") AS ""STOCK_MAYORISTA"""
     End Function
 
     ''' <summary>Warehouse requirements of the dates with what was requested and served (fecha_atendido: the last exit that served the line) and the

@@ -282,36 +282,32 @@ Public Class Persona_BL
 
     ''' <summary>The worker's first record is secuencia 1: the screens open secuencia 0 as a worker with no record.</summary>
     Public Shared Function NuevoDatosComplementarios(ByVal BE As Persona_BE.TrabajadorBE) As Boolean
-        Using l As New Datos.Lote
-            If l.Ejecutar("INSERT INTO trabajador (idpersona, " & ColumnasTrabajador & ") VALUES (@idpersona, " & Parametros(ColumnasTrabajador) & ")",
-                          Datos.DeBE(BE, "@secuencia", If(BE.Secuencia = 0, 1, BE.Secuencia), "@genero", Letra(BE.Genero), "@flag_egreso", Letra(BE.Flag_Egreso), "@fecha_ingreso", BE.FechaIngreso, "@fecha_egreso", BE.FechaEgreso)) = 0 Then Return False
-            GrabarMarcasLocales(l, BE)
-            l.Confirmar()
-        End Using
-        Return True
+        Return Grabar(BE, "INSERT INTO trabajador (idpersona, " & ColumnasTrabajador & ") VALUES (@idpersona, " & Parametros(ColumnasTrabajador) & ")",
+                      Datos.DeBE(BE, "@secuencia", If(BE.Secuencia = 0, 1, BE.Secuencia), "@genero", Letra(BE.Genero), "@flag_egreso", Letra(BE.Flag_Egreso), "@fecha_ingreso", BE.FechaIngreso, "@fecha_egreso", BE.FechaEgreso))
     End Function
 
     Public Shared Function ActualizaDatosComplementarios(ByVal BE As Persona_BE.TrabajadorBE) As Boolean
+        Return Grabar(BE, "UPDATE trabajador SET " & Asignaciones(ColumnasTrabajador) & " WHERE idpersona = @idpersona AND secuencia = @secuencia",
+                      Datos.DeBE(BE, "@genero", Letra(BE.Genero), "@flag_egreso", Letra(BE.Flag_Egreso), "@fecha_ingreso", BE.FechaIngreso, "@fecha_egreso", BE.FechaEgreso))
+    End Function
+
+    ''' <summary>Writes the worker's row (Sql) and, with it, the brands and stores ticked for the worker, as Marca_BL.TraerMarcasPorPersona and
+    ''' ReposicionesLocal_BL.traerLocalPorPersona read them; False when no row was written.</summary>
+    Private Shared Function Grabar(ByVal BE As Persona_BE.TrabajadorBE, ByVal Sql As String, ByVal Valores As Object()) As Boolean
         Using l As New Datos.Lote
-            If l.Ejecutar("UPDATE trabajador SET " & Asignaciones(ColumnasTrabajador) & " WHERE idpersona = @idpersona AND secuencia = @secuencia",
-                          Datos.DeBE(BE, "@genero", Letra(BE.Genero), "@flag_egreso", Letra(BE.Flag_Egreso), "@fecha_ingreso", BE.FechaIngreso, "@fecha_egreso", BE.FechaEgreso)) = 0 Then Return False
-            GrabarMarcasLocales(l, BE)
+            If l.Ejecutar(Sql, Valores) = 0 Then Return False
+            l.Ejecutar("DELETE FROM marca_persona WHERE idpersona = @id", "@id", BE.IdPersona)
+            For Each m In BE.Marcas
+                l.Ejecutar("INSERT INTO marca_persona (idpersona, codigo_marca) VALUES (@id, @IdMarca)", Datos.DeBE(m, "@id", BE.IdPersona))
+            Next
+            l.Ejecutar("DELETE FROM reposicion_local_persona WHERE idpersona = @id", "@id", BE.IdPersona)
+            For Each c In BE.Locales
+                l.Ejecutar("INSERT INTO reposicion_local_persona (idpersona, idlocal) VALUES (@id, @IdLocal)", Datos.DeBE(c, "@id", BE.IdPersona))
+            Next
             l.Confirmar()
         End Using
         Return True
     End Function
-
-    ''' <summary>The brands and stores ticked for the worker, as Marca_BL.TraerMarcasPorPersona and ReposicionesLocal_BL.traerLocalPorPersona read them.</summary>
-    Private Shared Sub GrabarMarcasLocales(ByVal l As Datos.Lote, ByVal BE As Persona_BE.TrabajadorBE)
-        l.Ejecutar("DELETE FROM marca_persona WHERE idpersona = @id", "@id", BE.IdPersona)
-        For Each m In BE.Marcas
-            l.Ejecutar("INSERT INTO marca_persona (idpersona, codigo_marca) VALUES (@id, @IdMarca)", Datos.DeBE(m, "@id", BE.IdPersona))
-        Next
-        l.Ejecutar("DELETE FROM reposicion_local_persona WHERE idpersona = @id", "@id", BE.IdPersona)
-        For Each c In BE.Locales
-            l.Ejecutar("INSERT INTO reposicion_local_persona (idpersona, idlocal) VALUES (@id, @IdLocal)", Datos.DeBE(c, "@id", BE.IdPersona))
-        Next
-    End Sub
 
     Private Shared Function Letra(ByVal c As Char) As String
         Return If(c = ChrW(0), Nothing, CStr(c))
