@@ -75,12 +75,12 @@ Public Class importarVentas
             If Not IsDBNull(fila("dniruc")) Then
                 Dim CodTipoIdentidad As String
                 Dim text_numero As String = fila("dniruc").ToString.Substring(0, 2)
-                ' A number starting with 10 or 20 is looked up as identity type 02, anything else
-                ' as 01. Substring needs at least two characters.
+                ' A number starting with 10 or 20 is looked up as identity type 01 (RUC), anything else
+                ' as 02 (DNI), the types a new customer is created with. Substring needs at least two characters.
                 If text_numero = "10" Or text_numero = "20" Then
-                    CodTipoIdentidad = "02"
-                Else
                     CodTipoIdentidad = "01"
+                Else
+                    CodTipoIdentidad = "02"
                 End If
 
                 Dim idpersona As Integer = 0
@@ -95,7 +95,7 @@ Public Class importarVentas
                     ' gives Nombres "D".
                     If text_numero = "10" Or text_numero <> "20" Then
                         Persona.Flag_PNatural = "S"
-                        Persona.Tipo_Identidad = "02"
+                        Persona.Tipo_Identidad = CodTipoIdentidad
                         Dim nombre_separado() As String
                         nombre_separado = RTrim(fila("rsnombre")).ToString.Split(CChar(" "))
                         Persona.Apellido_Paterno = nombre_separado(0)

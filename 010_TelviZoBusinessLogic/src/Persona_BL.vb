@@ -266,12 +266,12 @@ Public Class Persona_BL
 
     ''' <summary>Workers (persona_tipo 3) with their data, if any (names as the grid shows them; SECUENCIA null where none); Filtro is given SQL over c (trabajador).</summary>
     Public Shared Function ListarDatosComplementarios(ByVal Filtro As String) As DataTable
-        Return Datos.Tabla("SELECT p.idpersona, p.persona AS PERSONA, p.tipo_identidad AS TIPO_IDENTIDAD, p.numero_identidad AS NUMERO_IDENTIDAD, p.fecha_nac AS FECHA_NACIMIENTO, " &
+        Return Datos.Tabla("SELECT p.idpersona, p.persona AS PERSONA, p.tipo_identidad AS TIPO_IDENTIDAD, ti.abreviado AS tipo_documento, p.numero_identidad AS NUMERO_IDENTIDAD, p.fecha_nac AS FECHA_NACIMIENTO, " &
             "c.fecha_ingreso AS FECHA_INGRESO, c.fecha_egreso AS FECHA_EGRESO, c.codigoestado AS CODIGO_ESTADO, c.genero AS GENERO, c.saludobienvenida AS SALUDO_BIENVENIDA, " &
             "c.saludodespedida AS SALUDO_DESPEDIDA, e.empresa AS EMPRESA, a.area AS AREA, g.cargo AS CARGO, c.division AS DIVISION, c.gerencia AS GERENCIA, s.sede AS SEDE, " &
-            "c.idempresa AS IDEMPRESA, c.secuencia AS SECUENCIA FROM persona p INNER JOIN persona_tipo pt ON pt.idpersona = p.idpersona AND pt.tipo = 3 " &
+            "c.idempresa AS IDEMPRESA, c.secuencia AS SECUENCIA, m.modalidad AS MODALIDAD FROM persona p INNER JOIN persona_tipo pt ON pt.idpersona = p.idpersona AND pt.tipo = 3 " &
             "LEFT JOIN trabajador c ON c.idpersona = p.idpersona LEFT JOIN empresa e ON e.idempresa = c.idempresa " &
-            "LEFT JOIN area a ON a.idarea = c.idarea LEFT JOIN cargo g ON g.idcargo = c.idcargo LEFT JOIN sede s ON s.idsede = c.idsede WHERE 1 = 1" &
+            "LEFT JOIN area a ON a.idarea = c.idarea LEFT JOIN cargo g ON g.idcargo = c.idcargo LEFT JOIN sede s ON s.idsede = c.idsede LEFT JOIN modalidad m ON m.idmodalidad = c.idmodalidad LEFT JOIN tipo_identidad ti ON ti.tipo_identidad = p.tipo_identidad WHERE 1 = 1" &
             Datos.Filtro(Filtro) & " ORDER BY p.persona")
     End Function
 

@@ -257,7 +257,7 @@ Public Class Producto_BL
 
     ''' <summary>Fabrics (products with a technical sheet) of the season (the item of their characteristic TEMPORADAS); Filtro is given SQL over the product (alias a, its category as idcategoria).</summary>
     Public Shared Function listaTelasConFichaTecnica(ByVal Filtro As Object, ByVal Temporada As Object) As DataTable
-        Return Datos.Tabla("SELECT a.codigo_producto, a.producto, a.unidad_medida, a.marca, t.item AS temporada, pe.persona, f.* FROM producto_ficha_tecnica f " &
+        Return Datos.Tabla("SELECT a.codigo_producto, a.codigo_padre, a.producto, a.unidad_medida, a.marca, t.item AS temporada, pe.persona, f.* FROM producto_ficha_tecnica f " &
                            "JOIN (SELECT p.*, p.codigo_categoria AS idcategoria FROM producto p) a ON a.codigo_producto = f.codigo_producto LEFT JOIN (producto_caracteristica pc " &
                            "JOIN caracteristica c ON c.idcaracteristica = pc.idcaracteristica AND c.identificador = 'TEMPORADAS' JOIN caracteristica_item t ON t.iditem = pc.iditem) ON pc.codigo_producto = a.codigo_producto " &
                            "LEFT JOIN persona pe ON pe.idpersona = a.idpersona WHERE (@t = 0 OR t.iditem = @t)" & Datos.Filtro(Filtro) & " ORDER BY a.producto", "@t", CInt(Val(If(Temporada, 0))))
