@@ -12,6 +12,8 @@ CREATE TABLE IF NOT EXISTS mb_demo.almacen (
     flag_consignaciones varchar(1) DEFAULT 'N', flag_colas varchar(1) DEFAULT 'N', flag_externo varchar(1) DEFAULT 'N', flag_corporativo varchar(1) DEFAULT 'N',
     flag_cd varchar(1) DEFAULT 'N', flag_suministro varchar(1) DEFAULT 'N', flag_tela varchar(1) DEFAULT 'N',
     fecha_bloqueo timestamp, codigo_estado varchar(2) DEFAULT '01', idauditoria int DEFAULT 0);
+-- ALMACENES: the warehouses under the name that given SQL of 006 uses (ParteSalida, ParteMovInternos: a VENTAS user's filter).
+CREATE OR REPLACE VIEW mb_demo.almacenes AS SELECT * FROM mb_demo.almacen;
 CREATE TABLE IF NOT EXISTS mb_demo.almacen_proyecto (idalmacen int, idproyecto int);
 CREATE TABLE IF NOT EXISTS mb_demo.almacen_frente (idalmacen int, iditem int, idcaracteristica_frente int);
 CREATE TABLE IF NOT EXISTS mb_demo.almacen_categoria (idalmacen int, idcategoria int);

@@ -189,6 +189,7 @@ Public Class DocumentoVenta_BL
     Public Shared Function NuevoComercialMF(ByVal BE As DocumentoVenta_BE, ByVal BE_Kardex As Kardex_BE, ByVal BE_Mov As Object, ByVal BE_Cuotas As List(Of Movimiento_Caja_Venta_Cuotas_BE),
                                             ByVal BEGiftPos As Gift_Pos_BE, ByVal EnvioCentral As Boolean) As String
         Try
+            BE.Importe_Impuesto = BE.Importe_igv ' the sheet's igv (llenaDocumento), the header's tax
             If NuevoComercial(BE, BE_Kardex, BE_Mov, BE_Cuotas, BEGiftPos, Numerado:=True) = 0 Then Return "No existe la serie del documento " & BE.Codigo_Documento
             Return ""
         Catch ex As Exception

@@ -611,6 +611,28 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
+    ''' <summary>Partes de Salida (206) and Mov. Internos (199) under a user whose usuario_id starts with VENTAS open with no Error, their
+    ''' Almacén list being the branch's warehouse (ALMACEN PRINCIPAL of sucursal 1), which their filter reads from ALMACENES (issue 232).</summary>
+    <Fact>
+    Public Sub PartesDeUnUsuarioVentasListanElAlmacenDeSuSucursal()
+        Dim antes = Errores()
+        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the lists colour their rows by them
+        ConfigurationManager.AppSettings.Set("usuario_id", "VENTAS")
+        Try
+            For Each pantalla As Form In {New ParteSalida, New ParteMovInternos}
+                Using pantalla
+                    pantalla.Show()
+                    Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                    Assert.Empty(Errores().Except(antes))
+                    Assert.Equal({1}, CType(Ctl(pantalla, "cbAlmacen").Properties.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CInt(r("idalmacen"))))
+                End Using
+            Next
+        Finally
+            ConfigurationManager.AppSettings.Set("usuario_id", "ADMIN")
+            General.TB_Acceso = Nothing
+        End Try
+    End Sub
+
     ''' <summary>A transfer of the quantity of 6000100002 from ALMACEN PRINCIPAL to CD TELAS, saved as ParteEdit saves it: its exit's id.</summary>
     Private Shared Function Transferencia(cantidad As Decimal) As Integer
         Return Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 3, .Idalmacen_destino = 510, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D,

@@ -418,7 +418,7 @@ Public Class PantallasPuntoVentaTests
 
     ''' <summary>Importar Ventas (96): a sheet's manual boleta (BMANUAL) of series 004, brought in by Importar (its dialog hands back the row as
     ''' Abrir reads it), related and saved by Procesar, keeps the series and number of its row (the register's next boleta number took their place),
-    ''' and goes to the customer of its RUC (CLIENTE DEMO, 15; it was looked up as a DNI and made again).</summary>
+    ''' and goes to the customer of its RUC (CLIENTE DEMO, 15; it was looked up as a DNI and made again), with its igv as the header's tax (it was 0).</summary>
     <Fact>
     Public Sub Venta_importada_guarda_la_serie_y_el_numero_de_su_hoja()
         Dim numero = CInt(Now.Ticks Mod 900000) + 100000, nombre = "IMPORTADA " & Now.Ticks
@@ -438,7 +438,7 @@ Public Class PantallasPuntoVentaTests
                 t.Stop()
                 Ctl(pantalla, "BarLargeButtonItem2").PerformClick()
             End Using
-            Assert.Equal("4-" & numero & " 15", CStr(Ejecutar("SELECT numero_serie || '-' || numero_documento || ' ' || idpersona FROM cabecera_documento WHERE nombre = @n", "@n", nombre)))
+            Assert.Equal("4-" & numero & " 15 18.00", CStr(Ejecutar("SELECT numero_serie || '-' || numero_documento || ' ' || idpersona || ' ' || importe_impuesto FROM cabecera_documento WHERE nombre = @n", "@n", nombre)))
         Finally
             Ejecutar("DELETE FROM movimiento_caja_venta WHERE idtransaccion IN (SELECT idtransaccion FROM cabecera_documento WHERE nombre = @n)", "@n", nombre)
             Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion IN (SELECT idtransaccion FROM cabecera_documento WHERE nombre = @n)", "@n", nombre)
