@@ -79,14 +79,13 @@ namespace SPM
                         tipodocumento13 = "RUC";
                     documento_descripcion = "NOTA CRÉDITO ELECTRÓNICA";
                 }
-                // For a debit note, any modified type other than 01 ends as "RUC". The else
-                // belongs only to the "01" test, so even "03" is overwritten with "RUC" after
-                // being set to "DNI".
+                // For a debit note, a modified type of "03" gives "DNI" and any other modified
+                // type ends as "RUC".
                 if (cTipoDocumentoEmisor.Equals("08"))
                 {
                     if (vcTipoDocumentoModifica.Equals("03"))
                         tipodocumento13 = "DNI";
-                    if (vcTipoDocumentoModifica.Equals("01"))
+                    else if (vcTipoDocumentoModifica.Equals("01"))
                         tipodocumento13 = "RUC";
                     else
                         tipodocumento13 = "RUC";
@@ -111,10 +110,13 @@ namespace SPM
                 // and nothing is produced.
                 if (File.Exists(FileNamePDF)) { File.Delete(FileNamePDF); }
 
-                // The FileStream passed here has no other reference. It is released only when
-                // Doc.Close() closes the writer, so an exception before Close leaves the file
-                // locked and partly written.
-                PdfWriter PDFWriter = PdfWriter.GetInstance(Doc, new FileStream(FileNamePDF, FileMode.Create));
+                // The FileStream is closed by Doc.Close() through the writer, and the finally
+                // block below also releases it if the build stops early, leaving a partly
+                // written file.
+                FileStream fsPDF = new FileStream(FileNamePDF, FileMode.Create);
+                try
+                {
+                PdfWriter PDFWriter = PdfWriter.GetInstance(Doc, fsPDF);
 
                 iTextSharp.text.Font FontCab = FontFactory.GetFont("Arial", 12, 1);
                 iTextSharp.text.Font FontCabVar = FontFactory.GetFont("Arial", 10, 1);
@@ -508,6 +510,7 @@ namespace SPM
                 // above never reaches the document, so its smoothing and interpolation settings do
                 // not change the output.
                 Image qrcodeImage = iTextSharp.text.Image.GetInstance(bmp_qrcode, System.Drawing.Imaging.ImageFormat.Jpeg);
+                g.Dispose(); bm.Dispose(); bmp_qrcode.Dispose(); imageQRCode.Dispose();
                 float PorcentajeReduccion = 0;
 
                 // Integer division: 150 / qrcodeImage.Width is computed before it reaches the
@@ -517,7 +520,7 @@ namespace SPM
                 PorcentajeReduccion = 150 / qrcodeImage.Width;
                 qrcodeImage.ScalePercent((PorcentajeReduccion * 100));
                 pd_cabecera = new PdfPCell(qrcodeImage);
-                pd_cabecera.HorizontalAlignment = Element.ALIGN_MIDDLE;
+                pd_cabecera.HorizontalAlignment = Element.ALIGN_CENTER;
                 pd_cabecera.Border = Rectangle.NO_BORDER;
                 tdblHeaderColor.AddCell(pd_cabecera);
                 Phrase PhraseHashQR = new Phrase();
@@ -527,7 +530,7 @@ namespace SPM
                 PhraseHashQR.Add(new Chunk("http://cpe.empresa.example", FontTextoAzul));
                 pd_cabecera = new PdfPCell(PhraseHashQR);
                 pd_cabecera.Border = Rectangle.NO_BORDER;
-                pd_cabecera.VerticalAlignment = Element.ALIGN_JUSTIFIED_ALL;
+                pd_cabecera.VerticalAlignment = Element.ALIGN_TOP;
                 tdblHeaderColor.AddCell(pd_cabecera);
                 pdCell0_2 = new PdfPCell(tdblHeaderColor);
                 pdCell0_2.Border = Rectangle.NO_BORDER;
@@ -621,12 +624,18 @@ namespace SPM
                 cb.SetFontAndSize(bf, 8);
                 cb.SetTextMatrix(page.GetLeft(120), 20);
                 cb.EndText();
-                // A line is drawn from the current path point to 40 points short of the right
-                // edge, 50 points above the bottom. Only the page active at this moment gets it.
+                // A line is drawn from 40 points in from the left edge to 40 points short of the
+                // right edge, 50 points above the bottom. Only the page active at this moment gets it.
+                cb.MoveTo(Doc.PageSize.GetLeft(40f), Doc.PageSize.GetBottom(50f));
                 cb.LineTo(Doc.PageSize.Width - 40f, Doc.PageSize.GetBottom(50f));
                 cb.Stroke();
 
                 Doc.Close();
+                }
+                finally
+                {
+                    fsPDF.Dispose();
+                }
                 GC.Collect();
                 // The file is read back only after Doc.Close(), because iTextSharp flushes and
                 // finishes the PDF on close. Reading it earlier would return an incomplete
