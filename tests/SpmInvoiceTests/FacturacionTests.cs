@@ -82,9 +82,12 @@ namespace SpmInvoiceTests
         public void FnXmLEscribeFacturaYNotaDeCreditoFirmadas()
         {
             DataSet ds = Factura();
+            ds.Tables[0].Rows[0]["vcOtrosCargos"] = "0";
             Assert.True(new GenerarXML().fnXmL(Nombre, ds));
             XmlDocument factura = FirmadoValido(Nombre);
             Assert.Equal("Invoice", factura.DocumentElement.LocalName);
+            Assert.Single(factura.GetElementsByTagName("LegalMonetaryTotal", "urn:oasis:names:specification:ubl:schema:xsd:CommonAggregateComponents-2"));
+            Assert.Single(factura.GetElementsByTagName("PayableAmount", "urn:oasis:names:specification:ubl:schema:xsd:CommonBasicComponents-2"));
             Assert.Contains("SON CIENTO DIECIOCHO CON 00/100 SOLES", factura.InnerXml);
             Assert.Equal("S" + "F001-123", factura.GetElementsByTagName("Signature", SignedXml.XmlDsigNamespaceUrl)[0].Attributes["Id"].Value);
 
@@ -95,6 +98,7 @@ namespace SpmInvoiceTests
             XmlDocument nota = FirmadoValido("20000000001-07-FC01-7");
             Assert.Equal("CreditNote", nota.DocumentElement.LocalName);
             Assert.Equal(2, nota.GetElementsByTagName("CreditNoteLine", "urn:oasis:names:specification:ubl:schema:xsd:CommonAggregateComponents-2").Count);
+            Assert.Equal("100.00", nota.GetElementsByTagName("TaxExclusiveAmount", "urn:oasis:names:specification:ubl:schema:xsd:CommonBasicComponents-2")[0].InnerText);
         }
 
         [Fact]

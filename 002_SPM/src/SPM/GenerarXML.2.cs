@@ -691,9 +691,9 @@ namespace SPM
                                 objXML.Add(xTotales);
                             }
                         }
-                        // When other charges are present, a payable amount equal to the total is
-                        // added on top of any written above.
-                        if (otrosCargos != "")
+                        // When other charges are present and no totals were written above, a
+                        // payable amount equal to the total is added.
+                        if (otrosCargos != "" && xTotales.Parent == null)
                         {
                             xTotales.Add(new XElement(cac1 + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))));
                             objXML.Add(xTotales);
@@ -705,7 +705,7 @@ namespace SPM
                         // fixed at 0.00.
                         XElement xTotales = new XElement(cac + "LegalMonetaryTotal",
                                       new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(objCalculosIGV.vcMontoGravado)))),
-                                      new XElement(cac1 + "TaxExclusiveAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))),
+                                      new XElement(cac1 + "TaxExclusiveAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal) - Math.Abs(igv))),
                                       new XElement(cac1 + "AllowanceTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
                                       new XElement(cac1 + "ChargeTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
                                       new XElement(cac1 + "PrepaidAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
@@ -717,7 +717,7 @@ namespace SPM
                         // Debit notes carry the same figures under RequestedMonetaryTotal.
                         XElement xTotalesSolicitados = new XElement(cac + "RequestedMonetaryTotal",
                                       new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(objCalculosIGV.vcMontoGravado)))),
-                                      new XElement(cac1 + "TaxExclusiveAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))),
+                                      new XElement(cac1 + "TaxExclusiveAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal) - Math.Abs(igv))),
                                       new XElement(cac1 + "AllowanceTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
                                       new XElement(cac1 + "ChargeTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
                                       new XElement(cac1 + "PrepaidAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
@@ -730,6 +730,7 @@ namespace SPM
                 for (int fila = 0; fila < dtDetalle.Rows.Count; fila++)
                 {
                     DataRow row = dtDetalle.Rows[fila];
+                    xLinea = null;
 
                     decimal precioConIgv = 0;
                     decimal precioSinIgv = 0;
@@ -1108,7 +1109,7 @@ namespace SPM
                         string[] partesDocumento = row["vcCantidadItem"].ToString().Trim().Split('-');
                         xLinea = new XElement(uxt + "VoidedDocumentsLine",
                                       new XElement(cac1 + "LineID", row["cOrdenItem"].ToString().Trim().Trim()),
-                                      new XElement(cac1 + "DocumentTypeCode", dtDetalle.Rows[0]["cUnidadMedida"].ToString().Trim().Trim()),
+                                      new XElement(cac1 + "DocumentTypeCode", row["cUnidadMedida"].ToString().Trim().Trim()),
                                       new XElement(uxt + "DocumentSerialID", partesDocumento[0].ToString().Trim().Trim()),
                                       new XElement(uxt + "DocumentNumberID", partesDocumento[1].ToString().Trim().Trim()),
                                       new XElement(uxt + "VoidReasonDescription", row["vcDescripcionItem"].ToString().Trim()));
