@@ -54,6 +54,10 @@ namespace SPM
                 System.Threading.Thread.Sleep(1000);
             }
 
+            watcher.EnableRaisingEvents = false;
+            watcher.Created -= new FileSystemEventHandler(OnCreated);
+            watcher.Dispose();
+
             System.Console.ReadKey(true);
         }
 
@@ -201,11 +205,12 @@ namespace SPM
         public DataSet CargaLaFacturaTxtAlDataSet(string ArchivoTxt, DataSet dsFactura)
         {
             DataSet dsRetorno = new DataSet();
+            StreamReader streamReader = null;
             try
             {
                 EscribeArchSal(FileLog, DateTime.Now.ToString() + "    Lee el archivo  " + ArchivoTxt);
                 //Leer Archivo
-                StreamReader streamReader = new StreamReader(ArchivoTxt, Encoding.GetEncoding("iso-8859-1"));
+                streamReader = new StreamReader(ArchivoTxt, Encoding.GetEncoding("iso-8859-1"));
                 string sLinea = "";
                 int Contador = 0;
                 string[] Cabecera = null;
@@ -381,6 +386,10 @@ namespace SPM
             }
             catch (Exception Ex)
             {
+                if (streamReader != null)
+                {
+                    streamReader.Close();
+                }
                 EscribeArchSal(FileLog, DateTime.Now.ToString() + "   ");
                 EscribeArchSal(FileLog, DateTime.Now.ToString() + "   ---------------------------------------------------------------");
                 EscribeArchSal(FileLog, DateTime.Now.ToString() + "   ERROR AL TRATAR DE CARGAR LA FACTURA TXT A EL DATASE TXT");
