@@ -193,15 +193,16 @@ namespace SPMDL
         public bool ActualizarArchivos(HDocumentoBE oEntity)
         {
             bool OK = false;
+            DbConnection cnn = null;
             try
             {
                 String vcSQL = String.Empty;
                 DbCommand cmd;
-                DbConnection cnn = db.CreateConnection();
+                cnn = db.CreateConnection();
                 cnn.Open();
                 // Parameters are positional names @1..@3, bound in the order below. The ID in @3
                 // selects the row.
-                vcSQL = "update torberio_cpe.dbo.HDocumento WITH (NOLOCK) set ArchivoZIP = @1, vcFirmaDigital = @2 where IDDocumento=@3 ";
+                vcSQL = "update dbo.HDocumento WITH (NOLOCK) set ArchivoZIP = @1, vcFirmaDigital = @2 where IDDocumento=@3 ";
                 cmd = db.GetSqlStringCommand(vcSQL);
                 cmd.CommandTimeout = 100000000;
                 db.AddInParameter(cmd, "@1", DbType.Binary, oEntity.ArchivoZIP);
@@ -215,6 +216,10 @@ namespace SPMDL
             catch (Exception)
             {
                 OK = false;
+            }
+            finally
+            {
+                if (cnn != null) cnn.Dispose();
             }
             return OK;
         }
