@@ -96,8 +96,14 @@ namespace Utilitarios
             DataTable dtRecuperaInformacionXML = new DataTable();
             SqlDataAdapter adp = new SqlDataAdapter(com);
 
-            adp.Fill(dtRecuperaInformacionXML);
-            cnx.Close();
+            try
+            {
+                adp.Fill(dtRecuperaInformacionXML);
+            }
+            finally
+            {
+                cnx.Close();
+            }
 
             // With no matching header row, nothing is written and the method returns null.
             if ( dtRecuperaInformacionXML != null && dtRecuperaInformacionXML.Rows.Count > 0)
@@ -179,6 +185,8 @@ namespace Utilitarios
 
                 // The writer takes over the FileStream. It is closed when document.Close runs.
                 PdfWriter writer1 = PdfWriter.GetInstance(document, new System.IO.FileStream(strRutaPDF, System.IO.FileMode.Create));
+                try
+                {
                 Font titulo0_bold = FontFactory.GetFont("Arial", 12, Font.BOLD);
                 Font titulo1_bold = FontFactory.GetFont("Arial", 10, Font.BOLD);
                 Font titulo2_bold = FontFactory.GetFont("Arial", 8, Font.BOLD);
@@ -202,7 +210,7 @@ namespace Utilitarios
 
 
 
-                int countTotalCantidad = 0;
+                decimal countTotalCantidad = 0;
 
 
 
@@ -239,6 +247,7 @@ namespace Utilitarios
 
 
                 Image gif = Image.GetInstance(logo, System.Drawing.Imaging.ImageFormat.Jpeg);
+                logo.Dispose();
 
                 
 
@@ -527,8 +536,8 @@ namespace Utilitarios
                 sb3.Append(" Convert(Decimal(18,2),T1.vcValorUnitario) As vcValorUnitario,");
                 sb3.Append(" 0 As PORC_DESCUENTO, ");
                 sb3.Append(" 0 As DESCUENTO, ");
-                // Quantity is converted to Int here, which the units sum below relies on.
-                sb3.Append(" Convert(Int,T1.vcCantidadItem) As vcCantidadItem,");
+                // Quantity is converted to Decimal here, which the units sum below relies on.
+                sb3.Append(" Convert(Decimal(18,2),T1.vcCantidadItem) As vcCantidadItem,");
                 sb3.Append(" T1.vcValorVentaUnitarioSigv,");
                 sb3.Append(" '01' As cTipoPrecio,");
                 sb3.Append(" T1.vcValorVentaItemCigv,");
@@ -564,9 +573,14 @@ namespace Utilitarios
                 cnx.Open();
                 adp = new SqlDataAdapter(com);
 
-                adp.Fill(dt);
-
-                cnx.Close();
+                try
+                {
+                    adp.Fill(dt);
+                }
+                finally
+                {
+                    cnx.Close();
+                }
 
                 foreach (DataRow row in dt.Rows)
                 {
@@ -626,9 +640,9 @@ namespace Utilitarios
 
                     j = j + 1;
                     String cantidadTotalRevision = row["vcCantidadItem"].ToString();
-                    // The sum of the integer quantities appears in the footer as "TOTAL DE
+                    // The sum of the quantities appears in the footer as "TOTAL DE
                     // UNIDADES".
-                    countTotalCantidad = countTotalCantidad + Convert.ToInt32(row["vcCantidadItem"].ToString());
+                    countTotalCantidad = countTotalCantidad + Convert.ToDecimal(row["vcCantidadItem"].ToString());
 
                 }
 
@@ -702,6 +716,10 @@ namespace Utilitarios
                 graphics.DrawImage(code, new System.Drawing.Point(0, 0));
 
                 Image gif1 = Image.GetInstance(code, System.Drawing.Imaging.ImageFormat.Jpeg);
+                graphics.Dispose();
+                qrcodeImage.Dispose();
+                code.Dispose();
+                image.Dispose();
                 float ancho = 0;
 
             
@@ -713,7 +731,7 @@ namespace Utilitarios
                 gif1.ScalePercent(imagenpdf);
 
                 cellHeader = new PdfPCell(gif1);
-                cellHeader.HorizontalAlignment = Element.ALIGN_MIDDLE;
+                cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 cellHeader.Border = 0;
                 tableHeader.AddCell(cellHeader);
 
@@ -724,7 +742,7 @@ namespace Utilitarios
                 phraseQR.Add(new Chunk("http://cpe.tienda.example", concepto_azul));
                 cellHeader = new PdfPCell(phraseQR);
                 cellHeader.Border = 0;
-                cellHeader.VerticalAlignment = Element.ALIGN_JUSTIFIED_ALL;
+                cellHeader.VerticalAlignment = Element.ALIGN_TOP;
                 tableHeader.AddCell(cellHeader);
 
 
@@ -846,11 +864,13 @@ namespace Utilitarios
                 content.LineTo(document.PageSize.Width - 40, document.PageSize.GetBottom(50));
 
                 content.Stroke();
-
-
+                }
+                finally
+                {
                 // Closing flushes the PDF and closes the file stream. Reading the bytes before
                 // this point would get an incomplete file.
                 document.Close();
+                }
 
                 System.GC.Collect();
 
