@@ -29,7 +29,8 @@ namespace Notificaciones
                 string consulta = @"select * from Notificaciones where estado=1 ";
 
                 //Se crea la conexion que necesitaremos para pasarsela a la instrucción SqlCommand
-                SqlConnection conn = new SqlConnection(conexion);
+                using (SqlConnection conn = new SqlConnection(conexion))
+                {
 
                 //Se crea una instrucción SQL con la sintaxis SQL
                 SqlCommand comando = new SqlCommand(consulta, conn);
@@ -48,6 +49,7 @@ namespace Notificaciones
                 //Cerramos la conexión y liberamos el adaptador
                 conn.Close();
                 da.Dispose();
+                }
 
 
                 foreach (DataRow row in dt.Rows)
