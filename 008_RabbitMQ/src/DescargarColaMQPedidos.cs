@@ -75,8 +75,11 @@ namespace RabbitMQ
 
 
 
-            MD5 md5Hash = MD5.Create();
-            string hast = GetMd5Hash(md5Hash, cadena);
+            string hast;
+            using (MD5 md5Hash = MD5.Create())
+            {
+                hast = GetMd5Hash(md5Hash, cadena);
+            }
             if (nombrecola == "pedidos_down_dev" || nombrecola == "pedidos_down")
             {
                 // Positional scan: each ',' ends a field whose value runs from the last ':' to
