@@ -43,7 +43,7 @@ Namespace API.EC
         Public Property MeasurementUnit As String
         Public Property UnitMultiplier As Integer
         Public Property KitItensSellApart As Boolean
-        Public Property Ean As Integer
+        Public Property Ean As Long
         ''' <summary>
         ''' The property and its type share the name Files; VB resolves each by context.
         ''' </summary>
