@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 ''' </summary>
 Public Class BaseBe
 
-    Private _tipoConsulta As String
+    Private _tipoConsulta As String = "01"
     Public Property TipoConsulta() As String
         Get
             Return _tipoConsulta
