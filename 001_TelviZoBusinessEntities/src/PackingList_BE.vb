@@ -141,7 +141,7 @@ Public Class PackingList_BE
         Private _secuencia As Integer
         Private _codigo_producto As String
         Private _cantidad As Decimal
-        Private _codigo_unimed As Integer
+        Private _codigo_unimed As Decimal
 
         Public Property Secuencia() As Integer
             Get
