@@ -67,18 +67,18 @@ Public Class Produccion_BE
 
     Private _FECHA_CIERRE As String
     ''' <summary>
-    ''' FECHA_CIERRE is stored as text and converted on each access. The setter writes CStr(value),
-    ''' and the getter parses it with CDate, both under the current culture. A value written under
-    ''' one culture and read under another can be misread or fail to parse, and reading back only
-    ''' keeps what the text form holds.
+    ''' FECHA_CIERRE is stored as text and converted on each access. The setter writes the value in
+    ''' round-trip form under the invariant culture, and the getter parses it the same way. An unset
+    ''' value reads back as Date's default value.
     ''' </summary>
     Public Property FECHA_CIERRE() As Date
         Get
 
-            Return CDate(_FECHA_CIERRE)
+            If _FECHA_CIERRE Is Nothing Then Return Nothing
+            Return Date.Parse(_FECHA_CIERRE, System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.RoundtripKind)
         End Get
         Set(ByVal value As Date)
-            _FECHA_CIERRE = CStr(value)
+            _FECHA_CIERRE = value.ToString("o", System.Globalization.CultureInfo.InvariantCulture)
         End Set
     End Property
 

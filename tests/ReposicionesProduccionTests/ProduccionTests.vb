@@ -10,7 +10,7 @@ Public Class ProduccionTests
     <Fact>
     Public Sub Orden_de_produccion_pasa_por_sus_fases()
         Dim BL As New Produccion_BL
-        Dim BE As New Produccion_BE With {.FECHA_INICIO = Today, .FECHA_CIERRE = Today.AddDays(20), .GLOSA = "LOTE JEANS", .CODIGO_ESTADO = "01",
+        Dim BE As New Produccion_BE With {.FECHA_INICIO = Today, .GLOSA = "LOTE JEANS", .CODIGO_ESTADO = "01",
             .DETALLES = New List(Of Produccion_BE.DetalleBE) From {New Produccion_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .PRODUCCION = 120}}}
         Assert.True(BL.nuevo(BE))
         Assert.Equal(120D, CDec(BL.traerDetallePorID(BE.IDOT).Rows(0)("produccion")))
@@ -26,6 +26,10 @@ Public Class ProduccionTests
         Assert.True(BL.Actualizar_Fase(BE.IDOT, ot.IDAUDITORIA, siguiente, CInt(Fases_BL.Listar_Todos_Detalles(siguiente).Rows(0)("idresponsable")), CInt(Fases_BL.Obtener_Fase_Anterior(ot.IdFase).Rows(0)("idfase"))))
         Assert.Equal(2, BL.traer_historial(Today, Today).Select("IDOT = " & BE.IDOT).Length)
         Assert.Equal(siguiente, BL.traerPorID(BE.IDOT).IdFase)
+
+        ' The order has no closing date yet: it is edited as read back, and its fecha_cierre stays NULL.
+        Assert.True(BL.actualizar(BL.traerPorID(BE.IDOT)))
+        Assert.Equal(Date.MinValue, BL.traerPorID(BE.IDOT).FECHA_CIERRE)
     End Sub
 
     <Fact>
