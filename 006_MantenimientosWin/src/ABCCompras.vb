@@ -49,9 +49,15 @@ Public Class ABCCompras
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Incio()
+        If BackgroundWorker1.CancellationPending Then
+            e.Cancel = True
+        End If
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed Then
+            Return
+        End If
         Actualizar_Fin()
     End Sub
 
@@ -231,11 +237,10 @@ Public Class ABCCompras
                 dr("categoria") = gvProductos.GetRowCellValue(i, "categoria")
                 dr("linea") = gvProductos.GetRowCellValue(i, "linea")
                 dr("sublinea") = gvProductos.GetRowCellValue(i, "sublinea")
-                dr("importe_soles") = gvProductos.GetRowCellDisplayText(i, "importe_soles")
-                dr("sublinea") = gvProductos.GetRowCellValue(i, "importe_dolares")
-                dr("porc_importe_soles") = gvProductos.GetRowCellDisplayText(i, "porc_soles")
-                dr("acumulado_soles") = gvProductos.GetRowCellDisplayText(i, "acumulado_soles")
-                dr("porc_acumulado_soles") = gvProductos.GetRowCellDisplayText(i, "porc_acumulado")
+                dr("importe_soles") = gvProductos.GetRowCellDisplayText(i, "importe_consumo")
+                dr("porc_importe_soles") = gvProductos.GetRowCellDisplayText(i, "porc_consumo_soles")
+                dr("acumulado_soles") = gvProductos.GetRowCellDisplayText(i, "acumulado_consumo_soles")
+                dr("porc_acumulado_soles") = gvProductos.GetRowCellDisplayText(i, "porc_acumulado_consumo_soles")
                 PDTImprimir.Tables("RANKING_PRODUCTOS").Rows.Add(dr)
             Next
             PDTImprimir.Tables("RANKING_PRODUCTOS").AcceptChanges()
