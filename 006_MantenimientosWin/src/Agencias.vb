@@ -71,10 +71,12 @@ Public Class Agencias
         TB = DirectCast(GridControl1.DataSource, DataTable)
 
         ' Proposes the highest existing ID plus one. For IDs 3, 7 and 5 it proposes 8, and an
-        ' empty list proposes 1. The grid must already hold the DataTable from CargarDatos.
-        For Each row As DataRow In TB.Rows
-            If id < row("idagencia") Then id = row("idagencia")
-        Next
+        ' empty list proposes 1. If the grid holds no DataTable from CargarDatos it also proposes 1.
+        If TB IsNot Nothing Then
+            For Each row As DataRow In TB.Rows
+                If id < row("idagencia") Then id = row("idagencia")
+            Next
+        End If
 
         frm.txtID.EditValue = id + 1
 
