@@ -82,6 +82,8 @@ Public Class Ajuste_Edit
         If rgOpciones.SelectedIndex = 0 Then
             busAlmacen.Enabled = False
             busAlmacen.Filtro = Nothing
+            busMovIng.Filtro = Nothing
+            busMovSal.Filtro = Nothing
 
             ' Both options read these properties here and in Grabar, so the caller must set them
             ' before the form loads.
@@ -133,6 +135,7 @@ Public Class Ajuste_Edit
                     Me.Close()
                 End If
             End If
+            FRM.Dispose()
         End If
 
     End Sub
