@@ -51,6 +51,7 @@ Public Class AnalisisAsistencia
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         Actualizar_Fin()
     End Sub
 #End Region
@@ -112,7 +113,9 @@ Public Class AnalisisAsistencia
         Try
             '----------------extract records-----------------
             Dim sec As String = String.Empty
-            sec = " and DC.FECHA BETWEEN '" & Definiciones.MiFecha(CDate(deFechaInicio.EditValue)).Substring(0, 8) & "'  and '" & Definiciones.MiFecha(CDate(deFechaFin.EditValue)).Substring(0, 8) & "'"
+            Dim fechaInicio As Object = Me.Invoke(New Func(Of Object)(Function() deFechaInicio.EditValue))
+            Dim fechaFin As Object = Me.Invoke(New Func(Of Object)(Function() deFechaFin.EditValue))
+            sec = " and DC.FECHA BETWEEN '" & Definiciones.MiFecha(CDate(fechaInicio)).Substring(0, 8) & "'  and '" & Definiciones.MiFecha(CDate(fechaFin)).Substring(0, 8) & "'"
             TB = Persona_BL.listaRegAsistenciaSedeCentral(sec)
             '----------------extract records-----------------
         Catch ex As Exception
