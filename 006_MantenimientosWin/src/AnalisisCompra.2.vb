@@ -14,6 +14,7 @@ Partial Public Class AnalisisCompra
     Private WithEvents ArcScaleEffectLayerComponent2 As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleEffectLayerComponent
     Private WithEvents ArcScaleNeedleComponent2 As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleNeedleComponent
     Private WithEvents ArcScaleSpindleCapComponent2 As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleSpindleCapComponent
+    Private codigoProveedorConsulta As Double
 
     Private Sub btnActualizar_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizar.ItemClick
         actualizar()
@@ -26,10 +27,11 @@ Partial Public Class AnalisisCompra
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", "error", My.Resources.problema)
             Return
         Else
-            ' The dates are copied into fields on the UI thread because hilo_inicio runs on the
-            ' worker thread and uses these fields.
+            ' The dates and the supplier code are copied into fields on the UI thread because
+            ' hilo_inicio runs on the worker thread and uses these fields.
             fechaIni = deFechaInicio.EditValue
             fechaFin = deFechaFin.EditValue
+            codigoProveedorConsulta = Val(cboProveedores.Codigo)
 
             beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             ' Both buttons stay disabled until hilo_fin runs, which keeps a second query from
@@ -51,7 +53,7 @@ Partial Public Class AnalisisCompra
         Try
             ' Val gives 0 for a code with no leading digits. TB is only replaced when the call
             ' succeeds.
-            TB = AnalisisCompras_BL.analisisComprasPorFechas(fechaIni, fechaFin, Val(cboProveedores.Codigo))
+            TB = AnalisisCompras_BL.analisisComprasPorFechas(fechaIni, fechaFin, codigoProveedorConsulta)
         Catch ex As Exception
             msje_error = ex.Message
         End Try
