@@ -14,6 +14,7 @@ Partial Public Class AnalisisCompra
     Sub GuardaPlantilla()
         Dim BeP As New TelviZo.BusinessEntities.PlantillaERP_BE
         Dim Err As String
+        Dim Tmp As String = Nothing
         Dim Rpta As Boolean
         Try
             BeP.IDPlantilla = 0
@@ -24,7 +25,8 @@ Partial Public Class AnalisisCompra
             If Rpta Then
                 ' The layout is written to a temp path and read back as text, because the business
                 ' entity stores the XML as a string in Archivo.
-                Err = My.Computer.FileSystem.GetTempFileName() + ".xml"
+                Tmp = My.Computer.FileSystem.GetTempFileName()
+                Err = Tmp + ".xml"
                 Me.PivotGridControl1.SaveLayoutToXml(Err)
                 BeP.Archivo = IO.File.ReadAllText(Err)
                 Rpta = BLPlantillas.Agregar(BeP)
@@ -41,6 +43,11 @@ Partial Public Class AnalisisCompra
             ' Any failure in the dialog, file or business layer ends here as an alert and is not
             ' rethrown.
             Me.AlertControl1.Show(Me, "Consulte a Sistemas", ex.Message, My.Resources.problema)
+        Finally
+            If Tmp IsNot Nothing Then
+                IO.File.Delete(Tmp + ".xml")
+                IO.File.Delete(Tmp)
+            End If
         End Try
     End Sub
     Private Sub btnGuardaPlantilla_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles btnGuardaPlantilla.LinkClicked
