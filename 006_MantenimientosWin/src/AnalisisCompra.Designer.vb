@@ -781,7 +781,7 @@ Partial Class AnalisisCompra
         '
         Me.PivotGridField14.AreaIndex = 5
         Me.PivotGridField14.Caption = "Fecha Emi. OC"
-        Me.PivotGridField14.CellFormat.FormatString = "d2"
+        Me.PivotGridField14.CellFormat.FormatString = "d"
         Me.PivotGridField14.CellFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.PivotGridField14.FieldName = "fecha_emision"
         Me.PivotGridField14.Name = "PivotGridField14"
@@ -791,7 +791,7 @@ Partial Class AnalisisCompra
         '
         Me.PivotGridField15.AreaIndex = 17
         Me.PivotGridField15.Caption = "Fecha Entrega OC"
-        Me.PivotGridField15.CellFormat.FormatString = "d2"
+        Me.PivotGridField15.CellFormat.FormatString = "d"
         Me.PivotGridField15.CellFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.PivotGridField15.FieldName = "fecha_entrega"
         Me.PivotGridField15.Name = "PivotGridField15"
