@@ -41,11 +41,11 @@ Public Class AnalisisDistribucion
                     TBPresentaciones = Unidad_Medida_BL.ListaDetalles(DRP.Item("codigo_unimed"))
                     If TBPresentaciones.Rows.Count > 0 Then
                         For Each DR As DataRow In TBPresentaciones.Rows
-                            ' Boxes add up over every non-default presentation, but bottles are
-                            ' overwritten, so the last such presentation decides them. Example:
+                            ' Boxes and bottles are both overwritten, so the last such
+                            ' presentation decides them. Example:
                             ' cantidad 30 with factor 12 gives 2.5 boxes and 6 bottles.
                             If DR.Item("flag_predeterminado") <> "S" Then
-                                cajas += (DRP.Item("cantidad") / DR.Item("factor_alm_multiplica_por"))
+                                cajas = (DRP.Item("cantidad") / DR.Item("factor_alm_multiplica_por"))
                                 botellas = DRP.Item("cantidad") Mod DR.Item("factor_alm_multiplica_por")
                             End If
                         Next
@@ -151,6 +151,7 @@ Public Class AnalisisDistribucion
                     dr_liqui.Item("unidad_medida") = DRPRISALIDA.Item("unidad_medida")
                     dr_liqui.Item("producto") = DRPRISALIDA.Item("producto")
                     dr_liqui.Item("categoria") = DRPRISALIDA.Item("categoria")
+                    dr_liqui.Item("idcategoria") = DRPRISALIDA.Item("idcategoria")
                     dr_liqui.Item("linea") = DRPRISALIDA.Item("linea")
                     dr_liqui.Item("sublinea") = DRPRISALIDA.Item("sublinea")
                     dr_liqui.Item("cajas") = cajas
@@ -235,6 +236,7 @@ Public Class AnalisisDistribucion
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         hilo_fin()
     End Sub
 
