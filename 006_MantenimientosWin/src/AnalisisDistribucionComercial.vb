@@ -108,7 +108,9 @@ Public Class AnalisisDistribucionComercial
         ' The suffix is appended to the temp file name, for example
         ' "tmp1A2.tmp_AnalisisVentas.xls". Process.Start then opens the file with whatever program
         ' is associated with .xls.
-        Dim filename = My.Computer.FileSystem.GetTempFileName.ToString() & "_AnalisisVentas.xls"
+        Dim tmpName As String = My.Computer.FileSystem.GetTempFileName.ToString()
+        If IO.File.Exists(tmpName) Then IO.File.Delete(tmpName)
+        Dim filename = tmpName & "_AnalisisVentas.xls"
         Me.PivotGridControl1.ExportToXls(filename)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(filename)
@@ -184,10 +186,16 @@ Public Class AnalisisDistribucionComercial
             A.BEPlantillaXML = BEPlantillasXML
             If A.ShowDialog = DialogResult.OK Then
 
-                Dim filename As String = My.Computer.FileSystem.GetTempFileName & ".xml"
+                Dim tmpName As String = My.Computer.FileSystem.GetTempFileName
+                Dim filename As String = tmpName & ".xml"
                 ' The layout goes through a temp file because only its text is stored in Archivo.
-                PivotGridControl1.SaveLayoutToXml(filename)
-                BEPlantillasXML.Archivo = IO.File.ReadAllText(filename)
+                Try
+                    PivotGridControl1.SaveLayoutToXml(filename)
+                    BEPlantillasXML.Archivo = IO.File.ReadAllText(filename)
+                Finally
+                    If IO.File.Exists(filename) Then IO.File.Delete(filename)
+                    If IO.File.Exists(tmpName) Then IO.File.Delete(tmpName)
+                End Try
 
                 agregar = BLPlantillas.Agregar(BEPlantillasXML)
                 If agregar Then
@@ -285,13 +293,13 @@ Public Class AnalisisDistribucionComercial
         ' The AddRange order sets the indexes: Series(0) is the sales series fed from dtM, and
         ' Series(1) is the purchases series fed from dtM2.
         ccVentasMensuales.Series.AddRange(New DevExpress.XtraCharts.Series() {series2, series})
-        ' Points are sorted by month number only; the year is not part of the sort key.
-        For Each dr As DataRow In dtM.Select(Nothing, "nro_mes ASC ").ToArray
+        ' Points follow the row order, which is already ascending by date (month and year).
+        For Each dr As DataRow In dtM.Rows
             ccVentasMensuales.Series(0).Points.Add(New DevExpress.XtraCharts.SeriesPoint(dr("mes"), dr("importe")))
-            series.PointOptions.ValueNumericOptions.Format = DevExpress.XtraCharts.NumericFormat.Number
-            series.PointOptions.ValueNumericOptions.Precision = 2
+            series2.PointOptions.ValueNumericOptions.Format = DevExpress.XtraCharts.NumericFormat.Number
+            series2.PointOptions.ValueNumericOptions.Precision = 2
         Next
-        For Each dr As DataRow In dtM2.Select(Nothing, "nro_mes ASC ").ToArray
+        For Each dr As DataRow In dtM2.Rows
             ccVentasMensuales.Series(1).Points.Add(New DevExpress.XtraCharts.SeriesPoint(dr("mes"), dr("importe")))
             series.PointOptions.ValueNumericOptions.Format = DevExpress.XtraCharts.NumericFormat.Number
             series.PointOptions.ValueNumericOptions.Precision = 2
