@@ -325,7 +325,7 @@ Partial Class AnalisisDistribucionOC
         Me.GridColumn4.Caption = "Fecha Vencimiento"
         Me.GridColumn4.DisplayFormat.FormatString = "d"
         Me.GridColumn4.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.GridColumn4.FieldName = "fecha_entrega"
+        Me.GridColumn4.FieldName = "fecha_vencimiento"
         Me.GridColumn4.Name = "GridColumn4"
         Me.GridColumn4.Visible = True
         Me.GridColumn4.VisibleIndex = 13
