@@ -29,6 +29,7 @@ Public Class AnalisisDistribucionOC
     Dim msg_error As String
     Dim BL As AnalisisCompras_BL
     Private numero_oc As Integer
+    Private id_orden_actual As Object
 
     Private flag_corporativo As Integer
     Dim codigo As String
@@ -43,6 +44,7 @@ Public Class AnalisisDistribucionOC
         If frm.Tag = "1" Then
             actualizar()
         End If
+        frm.Dispose()
     End Sub
     Sub exportar()
         Dim file As String
@@ -71,6 +73,7 @@ Public Class AnalisisDistribucionOC
         ' RunWorkerAsync throws if the worker is still busy, so the buttons stay disabled until
         ' the completed handler turns them back on.
         bloqueaBotones(False)
+        id_orden_actual = gvPrincipal.GetFocusedRowCellValue("idorden")
         hiloDatos.RunWorkerAsync()
         Me.gcPrincipal.DataSource = Nothing
         Me.gvPrincipal.RefreshData()
@@ -96,7 +99,7 @@ Public Class AnalisisDistribucionOC
     End Sub
     Sub actualizar_inicio()
         Try
-            TBDet = AnalisisCompras_BL.analisisDistribucionPorOC(0, gvPrincipal.GetFocusedRowCellValue("idorden"), "")
+            TBDet = AnalisisCompras_BL.analisisDistribucionPorOC(0, id_orden_actual, "")
 
         Catch ex As Exception
             msg_error = ex.Message
