@@ -771,7 +771,7 @@ Partial Class AnalisisDistribucionPorOC
         Me.BandedGridColumn5.Caption = "Fecha Vencimiento"
         Me.BandedGridColumn5.DisplayFormat.FormatString = "d"
         Me.BandedGridColumn5.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.BandedGridColumn5.FieldName = "fecha_entrega"
+        Me.BandedGridColumn5.FieldName = "fecha_vencimiento"
         Me.BandedGridColumn5.Name = "BandedGridColumn5"
         Me.BandedGridColumn5.Visible = True
         '
