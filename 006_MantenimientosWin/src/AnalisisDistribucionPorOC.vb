@@ -23,6 +23,8 @@ Public Class AnalisisDistribucionPorOC
     Dim TBDet As New DataTable
 
     Dim msg_error As String
+    Dim msg_error_det As String
+    Dim id_orden As Object
 
     Dim BL As AnalisisCompras_BL
 
@@ -84,6 +86,7 @@ Public Class AnalisisDistribucionPorOC
 
         ' The grid is cleared after the worker starts. The new table is bound only in
         ' actualizar_fin, on the UI thread.
+        id_orden = gvPrincipal.GetFocusedRowCellValue("idorden")
         hiloDatos.RunWorkerAsync()
         gcDetalle.DataSource = Nothing
         gvDetalle.RefreshData()
@@ -119,9 +122,9 @@ Public Class AnalisisDistribucionPorOC
         Try
             ' The detail query ignores the search fields and uses only the focused header row's
             ' "idorden". This method runs on the worker thread.
-            TBDet = AnalisisCompras_BL.analisisDistribucionPorOC(0, gvPrincipal.GetFocusedRowCellValue("idorden"), "")
+            TBDet = AnalisisCompras_BL.analisisDistribucionPorOC(0, id_orden, "")
         Catch ex As Exception
-            msg_error = ex.Message
+            msg_error_det = ex.Message
         End Try
     End Sub
 
@@ -129,11 +132,11 @@ Public Class AnalisisDistribucionPorOC
         beProgreso.Visibility = BarItemVisibility.Never
         bloqueaBotones(True)
 
-        ' msg_error is shared by both workers and cleared once shown. On failure the grid keeps
+        ' msg_error_det belongs to the detail worker and is cleared once shown. On failure the grid keeps
         ' its previous data.
-        If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
-            msg_error = ""
+        If msg_error_det <> "" Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error_det, My.Resources.problema)
+            msg_error_det = ""
         Else
             gcDetalle.DataSource = TBDet
 
@@ -229,10 +232,10 @@ Public Class AnalisisDistribucionPorOC
     End Sub
 
     ''' <summary>
-    ''' Any click on the header grid reloads the detail for the focused order.
+    ''' A click on the header grid reloads the detail for the focused order, unless a detail load is still running.
     ''' </summary>
     Private Sub gcPrincipal_Click(sender As System.Object, e As System.EventArgs) Handles gcPrincipal.Click
-        actualizar()
+        If Not hiloDatos.IsBusy Then actualizar()
     End Sub
 
 
