@@ -771,6 +771,7 @@ Partial Class AnalisisEstadosSolicitudes
         Me.GridBand5.Columns.Add(Me.BandedGridColumn8)
         Me.GridBand5.Columns.Add(Me.BandedGridColumn9)
         Me.GridBand5.Columns.Add(Me.BandedGridColumn10)
+        Me.GridBand5.Columns.Add(Me.BandedGridColumn11)
         Me.GridBand5.Name = "GridBand5"
         Me.GridBand5.Width = 566
         '
