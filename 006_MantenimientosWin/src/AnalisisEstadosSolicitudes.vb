@@ -30,6 +30,7 @@ Public Class AnalisisEstadosSolicitudes
         If n.Tag = "1" Then
             actualizar()
         End If
+        n.Dispose()
 
     End Sub
 
@@ -43,6 +44,7 @@ Public Class AnalisisEstadosSolicitudes
                 If x.Tag = "1" Then
                     actualizar()
                 End If
+                x.Dispose()
             End If
         End If
 
@@ -63,6 +65,7 @@ Public Class AnalisisEstadosSolicitudes
             Dim vg As New Ver_Auditoria
             vg.Id_Registro = CInt(gvPrincipal.GetFocusedRowCellValue("IDAUDITORIA"))
             vg.ShowDialog()
+            vg.Dispose()
         End If
 
     End Sub
@@ -85,7 +88,7 @@ Public Class AnalisisEstadosSolicitudes
         btnActualizar.Enabled = False
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
 
-        TBResultado.Rows.Clear()
+        TBResultado = TBResultado.Clone()
 
         hiloDatos.RunWorkerAsync()
 
