@@ -131,7 +131,7 @@ Public Class AnalisisGastos
         Try
             ' The list is cleared first so repeated calls do not duplicate the links.
             navLista2.ItemLinks.Clear()
-            TBConsulta = BLPlantillas.Lista(CType(5011, Definiciones.eTipoConsulta), True)
+            TBConsulta = BLPlantillas.Lista(CType(5000, Definiciones.eTipoConsulta), True)
             Dim NavBarItem3 As DevExpress.XtraNavBar.NavBarItem
 
             ' pos is 1-based, so rows are read at pos - 1 and each item gets a distinct name such
