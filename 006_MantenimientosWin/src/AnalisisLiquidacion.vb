@@ -184,12 +184,13 @@ Public Class AnalisisLiquidacion
         btnActualizar.Enabled = True
 
         If msje_error <> "" Then
+            datos = False
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msje_error, My.Resources.problema)
             Return
         End If
 
         PivotGridControl1.DataSource = TB
-        ' This flag allows printing only after a load has succeeded at least once.
+        ' This flag allows printing only while the latest load has succeeded.
         datos = True
 
 
@@ -207,6 +208,7 @@ Public Class AnalisisLiquidacion
         ByVal sender As Object,
         ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) _
         Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Return
         hilo_fin()
 
     End Sub
@@ -235,6 +237,7 @@ Public Class AnalisisLiquidacion
 
     Private Sub btnAprobar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAprobar.ItemClick
         validar()
+        If cboVendedores.Codigo = Nothing Or cboOrdenDistribucion.Codigo = Nothing Then Return
         Dim msje As New Mensaje_Confirmacion
         msje.Titulo = "Análisis de Liquidación"
         msje.Mensaje = "¿Esta seguro de aprobar la OD N° : " + cboOrdenDistribucion.Descripcion + "?"
