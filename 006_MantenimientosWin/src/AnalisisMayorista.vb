@@ -213,9 +213,12 @@ Public Class AnalisisMayorista
             If f.ShowDialog = DialogResult.OK Then
                 ' The layout is written to a temporary file and read back as text, because the XML
                 ' is stored in BE.Archivo.
-                Dim s As String = My.Computer.FileSystem.GetTempFileName & ".xml"
+                Dim t As String = My.Computer.FileSystem.GetTempFileName
+                Dim s As String = t & ".xml"
                 PivotGridControl1.SaveLayoutToXml(s)
                 BE.Archivo = IO.File.ReadAllText(s)
+                IO.File.Delete(s)
+                IO.File.Delete(t)
                 If BLPlantillas.Agregar(BE) = True Then
                     AlertControl1.Show(Me, "Grabado", "Se Grabo la Vista Actual", My.Resources.ok)
                     CargaPlantillas()
