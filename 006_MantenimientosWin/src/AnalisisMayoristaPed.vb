@@ -84,6 +84,10 @@ Public Class AnalisisMayoristaPed
 
     Public Sub actualizar_inicio()
         Try
+            Dim fechaInicio As Object = Nothing
+            Dim fechaFin As Object = Nothing
+            ' The editors belong to the UI thread, so they are read there.
+            Me.Invoke(New Windows.Forms.MethodInvoker(Sub()
             filtro = ""
             ' The added 99999 row and an empty selection both show this caption, so either one
             ' means no seller filter. This text must stay equal to the row caption added in
@@ -96,7 +100,10 @@ Public Class AnalisisMayoristaPed
             If cbZona.EditValue <> Nothing And cbZona.Text <> "TODAS LAS ZONAS" Then
                 filtro = filtro & " and f.idzona = " & CLng(cbZona.EditValue) & " "
             End If
-            TB = BL.VerReporteMayoristaPed(deFechaInicio.EditValue, deFechaFin.EditValue, filtro)
+            fechaInicio = deFechaInicio.EditValue
+            fechaFin = deFechaFin.EditValue
+                                                      End Sub))
+            TB = BL.VerReporteMayoristaPed(fechaInicio, fechaFin, filtro)
 
         Catch ex As Exception
             msg_error = ex.Message
@@ -204,6 +211,8 @@ Public Class AnalisisMayoristaPed
                 rutatemp = My.Computer.FileSystem.GetTempFileName() + ".xml"
                 PivotGridControl1.SaveLayoutToXml(rutatemp)
                 Plantilla.Archivo = IO.File.ReadAllText(rutatemp)
+                IO.File.Delete(rutatemp)
+                IO.File.Delete(rutatemp.Substring(0, rutatemp.Length - 4))
                 If BLPlantillas.Agregar(Plantilla) = True Then
                     AlertControl1.Show(Me, "Grabado", "Se Grabo la Vista Actual", My.Resources.ok)
                     CargaPlantillas()
