@@ -62,9 +62,11 @@ Public Class AnalisisOD
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Me.Buscar_Incio()
+        If BackgroundWorker1.CancellationPending Then e.Cancel = True
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed Then Exit Sub
         Me.Buscar_Fin()
     End Sub
 
