@@ -19,12 +19,13 @@ Partial Class AnalisisPPTO
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.components = New System.ComponentModel.Container()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar3 = New DevExpress.XtraBars.Bar()
         Me.btnActualizar = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
-        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController(Me.components)
         Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
