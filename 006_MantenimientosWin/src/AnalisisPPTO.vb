@@ -12,7 +12,7 @@ Public Class AnalisisPPTO
             ' as importe and fecha_emision.
             Me.pvPPTO.DataSource = TB
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
