@@ -11,6 +11,9 @@ Public Class AnalisisPartidas
     Private TB As New DataTable
     Private msg_error As String
     Private filtro As String
+    Private almacenConsulta As Object
+    Private fechaInicioConsulta As Object
+    Private fechaFinConsulta As Object
     Public Sub validaUsuario()
         Try
             ' IIf gives 0 (Always) when access is granted and 1 (Never) when it is not. If the
@@ -62,6 +65,9 @@ Public Class AnalisisPartidas
                 Me.btnExportar.Enabled = False
                 Me.pgPartidas.DataSource = Nothing
                 pgPartidas.RefreshData()
+                almacenConsulta = Me.cbAlmacen.EditValue
+                fechaInicioConsulta = Me.deFechaInicio.EditValue
+                fechaFinConsulta = Me.deFechaFin.EditValue
                 Me.BackgroundWorker1.RunWorkerAsync()
             End If
         End If
@@ -73,8 +79,8 @@ Public Class AnalisisPartidas
     Public Sub actualiza_inicio()
         Try
             ' CInt makes the warehouse id go into the filter as a plain integer.
-            filtro = "h.idalmacen=" & CInt(cbAlmacen.EditValue) & ""
-            TB = ConsultasStock_BL.AnalisisPartidas(Me.deFechaInicio.EditValue, Me.deFechaFin.EditValue, filtro)
+            filtro = "h.idalmacen=" & CInt(almacenConsulta) & ""
+            TB = ConsultasStock_BL.AnalisisPartidas(fechaInicioConsulta, fechaFinConsulta, filtro)
         Catch ex As Exception
             msg_error = ex.Message
         End Try
@@ -271,9 +277,9 @@ Public Class AnalisisPartidas
             dia = menor
             ' DataTable.Compute returns DBNull when no row falls in the window, so this flag turns
             ' an empty window into a zero amount. Each window runs from menor to menor plus 7 days
-            ' inclusive.
-            Dim t As Boolean = IsDBNull(TB.Compute("sum(costo_movimiento)", "fecha>=#" & menor.ToString("MM/dd/yyyy") & "# and fecha<=#" & menor.AddDays(7).ToString("MM/dd/yyyy") & "#"))
-            max = IIf(t, 0, TB.Compute("sum(costo_movimiento)", "fecha>=#" & menor.ToString("MM/dd/yyyy") & "# and fecha<=#" & menor.AddDays(7).ToString("MM/dd/yyyy") & "#"))
+            ' inclusive, including any time of day on the last day.
+            Dim t As Boolean = IsDBNull(TB.Compute("sum(costo_movimiento)", "fecha>=#" & menor.ToString("MM/dd/yyyy") & "# and fecha<#" & menor.AddDays(8).ToString("MM/dd/yyyy") & "#"))
+            max = IIf(t, 0, TB.Compute("sum(costo_movimiento)", "fecha>=#" & menor.ToString("MM/dd/yyyy") & "# and fecha<#" & menor.AddDays(8).ToString("MM/dd/yyyy") & "#"))
             index += 1
             r = dt.NewRow
             r("semana") = index
