@@ -4,6 +4,11 @@ Imports TelviZo
 Public Class AnalisisPedido
     Dim fechaIni As Date
     Dim fechaFin As Date
+    Dim valorFechaIni As Object
+    Dim valorFechaFin As Object
+    Dim codigoCliente As Object
+    Dim zonaSel As Object
+    Dim pedidoTipoSel As Object
     Dim TB As New DataTable
     Dim TBPresentaciones As New DataTable
     Dim msg_error As String
@@ -60,6 +65,11 @@ Public Class AnalisisPedido
         Me.beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         Me.btnActualizar.Enabled = False
         Me.btnBuscar.Enabled = False
+        valorFechaIni = Me.deFechaInicio.EditValue
+        valorFechaFin = Me.deFechaFin.EditValue
+        codigoCliente = Me.cboClientes.Codigo
+        zonaSel = Me.cbZona.EditValue
+        pedidoTipoSel = Me.cbPedidoTipo.EditValue
         BackgroundWorker1.RunWorkerAsync()
     End Sub
 
@@ -69,9 +79,9 @@ Public Class AnalisisPedido
     ''' </summary>
     Sub hilo_inicio()
         Try
-            fechaIni = Me.deFechaInicio.EditValue
-            fechaFin = Me.deFechaFin.EditValue
-            Me.TB = Me.BLPedido.analisisPedido(fechaIni, fechaFin, Me.cboClientes.Codigo, Me.cbZona.EditValue, Me.cbPedidoTipo.EditValue)
+            fechaIni = valorFechaIni
+            fechaFin = valorFechaFin
+            Me.TB = Me.BLPedido.analisisPedido(fechaIni, fechaFin, codigoCliente, zonaSel, pedidoTipoSel)
         Catch ex As Exception
             msg_error = ex.Message
         End Try
@@ -106,9 +116,9 @@ Public Class AnalisisPedido
                                 If drpre("flag_predeterminado") <> "S" Then
                                     ' For example, cantidad 25 with factor 12 gives cajas 25/12 =
                                     ' 2.08, shown as 2 after Fix, and botellas 25 Mod 12 = 1.
-                                    ' Cajas adds up over every non-default presentation, while
-                                    ' botellas keeps the remainder of the last one.
-                                    cajas += (drPedido("cantidad") / drpre("factor_alm_multiplica_por"))
+                                    ' Cajas and botellas both come from the last non-default
+                                    ' presentation.
+                                    cajas = (drPedido("cantidad") / drpre("factor_alm_multiplica_por"))
                                     botellas = (drPedido("cantidad") Mod drpre("factor_alm_multiplica_por"))
                                 End If
                             Next
@@ -143,9 +153,9 @@ Public Class AnalisisPedido
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", cFileName), "OK", My.Resources.ok)
 
         Else
-            ' GetTempFileName creates an empty .tmp file. The export is a second file whose name
-            ' is that path plus the suffix, and the shell then opens it.
-            cFileName = My.Computer.FileSystem.GetTempFileName().ToString & "_AnalisisPedido.xlsx"
+            ' The export gets a random name plus the suffix in the temp folder, and the shell
+            ' then opens it.
+            cFileName = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName() & "_AnalisisPedido.xlsx")
             PivotGridControl1.ExportToXlsx(cFileName, Opt)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(cFileName)
@@ -164,7 +174,8 @@ Public Class AnalisisPedido
             Dim TBPedido As New DataTable
             Dim ds As New DataSet
             Dim dr As DataRow = Nothing
-            Dim direccionTemporalXLSX As String = My.Computer.FileSystem.GetTempFileName() & "_repx"
+            Dim archivoTemporal As String = My.Computer.FileSystem.GetTempFileName()
+            Dim direccionTemporalXLSX As String = archivoTemporal & "_repx"
             Dim bl As New BusinessLogic.RPTComercial_BL
             Dim debe As New BusinessEntities.Empresa_BE
             ds = bl.analisisVentas
@@ -196,7 +207,8 @@ Public Class AnalisisPedido
             ds.Tables(0).AcceptChanges()
             ' The first row's "archivo" holds the report layout. With no row, nothing is printed.
             TBPlantilla = BusinessLogic.Plantilla_BL.Lista_CB(5014, "S")
-            If IsNothing(TBPlantilla) Or TBPlantilla.Rows.Count = 0 Then
+            If IsNothing(TBPlantilla) OrElse TBPlantilla.Rows.Count = 0 Then
+                System.IO.File.Delete(archivoTemporal)
                 AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continuar.", "", My.Resources.problema)
                 Exit Sub
             End If
@@ -205,6 +217,8 @@ Public Class AnalisisPedido
             System.IO.File.WriteAllText(direccionTemporalXLSX, TBPlantilla.Rows(0)("archivo"))
 
             RPT.LoadLayout(direccionTemporalXLSX)
+            System.IO.File.Delete(direccionTemporalXLSX)
+            System.IO.File.Delete(archivoTemporal)
 
             RPT.DataSource = ds
             RPT.SqlConnection1.ConnectionString = BusinessEntities.General.Conexion
@@ -284,9 +298,12 @@ Public Class AnalisisPedido
             If _PlantillaXML_Edit.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 ' The layout can only be written to a file, so it is saved to a temp file and read
                 ' back as text for storage.
-                Dim cFileName = My.Computer.FileSystem.GetTempFileName() & ".xml"
+                Dim cTempBase = My.Computer.FileSystem.GetTempFileName()
+                Dim cFileName = cTempBase & ".xml"
                 PivotGridControl1.SaveLayoutToXml(cFileName)
                 BE.Archivo = System.IO.File.ReadAllText(cFileName)
+                System.IO.File.Delete(cFileName)
+                System.IO.File.Delete(cTempBase)
                 If BLPlantillas.Agregar(BE) Then
 
                     AlertControl1.Show(Me, "Grabado", "Se Grabo la Vista Actual", My.Resources.ok)
