@@ -93,9 +93,9 @@ Public Class AnalisisRQ
     End Sub
 
     Public Sub Exportar()
-        ' The suffix goes onto a fresh temp file path, so the spreadsheet gets a unique name in
+        ' The suffix goes onto a random file name, so the spreadsheet gets a unique name in
         ' the temp folder.
-        Dim Nombre As String = My.Computer.FileSystem.GetTempFileName.ToString & "_AnalisisRQ.xls"
+        Dim Nombre As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName() & "_AnalisisRQ.xls")
         gvAnalisisRQ.ExportToXls(Nombre)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.
