@@ -56,8 +56,10 @@ Public Class AnalisisStock
     End Sub
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         CargarDatos_Inicio()
+        e.Cancel = BackgroundWorker1.CancellationPending
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed Then Exit Sub
         CargarDatos_Fin()
     End Sub
     Public Sub validaUsuario()
@@ -346,9 +348,15 @@ Public Class AnalisisStock
             If frmAgregaPlantilla.ShowDialog() = DialogResult.OK Then
                 ' The layout goes through a temp XML file because the stored template is the
                 ' file's text, not a path.
-                Dim archivo As String = My.Computer.FileSystem.GetTempFileName() & ".xml"
-                PivotGridControl1.SaveLayoutToXml(archivo)
-                BETempPlantilla.Archivo = IO.File.ReadAllText(archivo)
+                Dim temporal As String = My.Computer.FileSystem.GetTempFileName()
+                Dim archivo As String = temporal & ".xml"
+                Try
+                    PivotGridControl1.SaveLayoutToXml(archivo)
+                    BETempPlantilla.Archivo = IO.File.ReadAllText(archivo)
+                Finally
+                    IO.File.Delete(archivo)
+                    IO.File.Delete(temporal)
+                End Try
                 If BLPlantillas.Agregar(BETempPlantilla) Then
                     AlertControl1.Show(Me, "Grabado", "Se Grabo la Vista Actual", My.Resources.ok)
                     CargaPlantillas()
