@@ -104,8 +104,8 @@ Public Class AnalisisStockTalratro
                     Dim botellas_stock As Decimal = 0
                     Dim cajas_stock_anterior As Decimal = 0
                     Dim botellas_stock_anterior As Decimal = 0
-                    ' Rows with unit "04" take no conversion; only cajas_compra is filled, from
-                    ' stock_fecha, and every other new column is 0.
+                    ' Rows with unit "04" take no conversion; only cajas_compra and cajas_stock are
+                    ' filled, from ingreso_compras and stock_fecha, and every other new column is 0.
                     If row("codigo_unimed") <> "04" Then
                         tb1 = TelviZo.BusinessLogic.Unidad_Medida_BL.ListaDetalles(row("codigo_unimed"))
                         ' When the unit has no detail rows, the new columns stay DBNull for this
@@ -128,8 +128,8 @@ Public Class AnalisisStockTalratro
                                         cajas_salida = cajas_salida + (IIf(IsDBNull(row("salidas")), 0, row("salidas")) / row1("factor_alm_multiplica_por"))
                                         botellas_salida = IIf(IsDBNull(row("salidas")), 0, row("salidas")) Mod row1("factor_alm_multiplica_por")
                                     Else
-                                        cajas_otros = 0
-                                        botellas_otros = 0
+                                        cajas_salida = 0
+                                        botellas_salida = 0
                                     End If
 
                                     If Not IsDBNull(row("otros_ingresos")) Then
@@ -170,13 +170,13 @@ Public Class AnalisisStockTalratro
                             row("botellas_anterior") = botellas_stock_anterior
                         End If
                     Else
-                        row("cajas_compra") = IIf(IsDBNull(row("stock_fecha")), 0, row("stock_fecha"))
+                        row("cajas_compra") = IIf(IsDBNull(row("ingreso_compras")), 0, row("ingreso_compras"))
                         row("botellas_compra") = 0
                         row("cajas_otros") = 0
                         row("botellas_otros") = 0
                         row("cajas_salida") = 0
                         row("botellas_salida") = 0
-                        row("cajas_stock") = 0
+                        row("cajas_stock") = IIf(IsDBNull(row("stock_fecha")), 0, row("stock_fecha"))
                         row("botellas_stock") = 0
                         row("cajas_anterior") = 0
                         row("botellas_anterior") = 0
