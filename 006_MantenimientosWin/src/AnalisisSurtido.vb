@@ -84,10 +84,10 @@ Public Class AnalisisSurtido
     Public Sub Editar()
     End Sub
     Public Sub Exportar()
-        ' GetTempFileName returns a new unique temp path on each call, so repeated exports never
+        ' A new GUID gives a unique temp path on each call, so repeated exports never
         ' overwrite each other. The .xlsx suffix lets Windows pick the spreadsheet program when
         ' the file is opened.
-        Dim filename As String = My.Computer.FileSystem.GetTempFileName.ToString + "_AnalisisSurtido.xlsx"
+        Dim filename As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString() + "_AnalisisSurtido.xlsx")
         GridView2.ExportToXlsx(filename)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the exported file with the program associated with .xlsx, after the user has been
