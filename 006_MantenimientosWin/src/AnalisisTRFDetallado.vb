@@ -158,6 +158,7 @@ Public Class AnalisisTRFDetallado
         Try
             Dim condicion_cab As String = ""
 
+            Me.Invoke(New Action(Sub()
             If txtTrf.EditValue = Nothing Or txtTrf.EditValue = "" Then
                 'trf
                 condicion_cab = condicion_cab + " AND ( CAST ( A.FECHA_EMISION AS DATE ) BETWEEN '" & deFechaInicioEmision.EditValue & "' AND '" & deFechaFinEmision.EditValue & "') "
@@ -306,6 +307,9 @@ Public Class AnalisisTRFDetallado
 
             End If
 
+
+            End Sub))
+            If msg_error <> "" Then Exit Sub
 
             TB = BLInterfaces.traerInterfacesDetallado(condicion_cab)
         Catch ex As Exception
