@@ -108,13 +108,13 @@ Partial Public Class AnalisisVentas
         ' Series(1) by position.
         ccVentasMensuales.Series.AddRange(New DevExpress.XtraCharts.Series() {serieVMC, serieCMC})
 
-        For Each Rr As DataRow In TB_Ventas.Select(Nothing, "nro_mes ASC ")
+        For Each Rr As DataRow In TB_Ventas.Rows
             ccVentasMensuales.Series(0).Points.Add(New DevExpress.XtraCharts.SeriesPoint(Rr("mes"), Rr("importe")))
-            serieCMC.PointOptions.ValueNumericOptions.Format = DevExpress.XtraCharts.NumericFormat.Number
-            serieCMC.PointOptions.ValueNumericOptions.Precision = 2
+            serieVMC.PointOptions.ValueNumericOptions.Format = DevExpress.XtraCharts.NumericFormat.Number
+            serieVMC.PointOptions.ValueNumericOptions.Precision = 2
         Next
 
-        For Each Rr As DataRow In TB_General.Select(Nothing, "nro_mes ASC ")
+        For Each Rr As DataRow In TB_General.Rows
             ccVentasMensuales.Series(1).Points.Add(New DevExpress.XtraCharts.SeriesPoint(Rr("mes"), Rr("importe")))
             serieCMC.PointOptions.ValueNumericOptions.Format = DevExpress.XtraCharts.NumericFormat.Number
             serieCMC.PointOptions.ValueNumericOptions.Precision = 2
