@@ -34,6 +34,7 @@ Public Class AperturarSaldosIniciales
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Return
         Procesar_Fin()
     End Sub
 
