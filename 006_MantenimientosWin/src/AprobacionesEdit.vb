@@ -168,6 +168,10 @@ Public Class AprobacionesEdit
             Dim detalle As Aprobaciones_BE.AprobacionesDetalle_BE
 
             For Each dr As DataRow In TB.Rows
+                If dr("idgrupo_aprobacion") = 0 Then
+                    AlertControl1.Show(Me, "Error", "Elija un grupo para cada registro.", "error", My.Resources.problema)
+                    Return
+                End If
                 detalle = New Aprobaciones_BE.AprobacionesDetalle_BE
                 detalle.Idgrupo_aprobacion = dr("idgrupo_aprobacion")
                 detalle.Requerido = dr("requerido")
