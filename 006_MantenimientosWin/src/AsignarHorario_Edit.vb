@@ -145,7 +145,7 @@ Public Class AsignarHorario_Edit
             Dim VerAsis As DataTable
             VerAsis = BL.Persona_BL.Listar_Personas_Horarios_X_Key(BE)
 
-            If VerAsis.Rows.Count > 0 Then
+            If VerAsis.Rows.Count > 0 AndAlso Not (Flag_nuevo = "N" AndAlso BE.Codigo_Horario = CodigoHorario) Then
 
                 AlertControl1.Show(Me, "Denegado", "Ya existe Horario para el trabajador seleccionado", "", My.Resources.problema)
                 cbHorario.Focus()
