@@ -322,6 +322,11 @@ Public Class AuditoriaCosto
 
 
                 AlertControl1.Show(Me, "Denegado", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", Msje_Error, My.Resources.problema)
+                If gvDetalle.DataRowCount - 1 = contDet Then
+                    contDet = -1
+                    TimerDetalle.Stop()
+                    beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                End If
 
 
 
@@ -362,10 +367,12 @@ Public Class AuditoriaCosto
     ''' </summary>
     Private Sub ProcesarCostos()
         If IsNothing(TBDet) Then
+            TimerDetalle.Stop()
             AlertControl1.Show(Me, "Denegado", "No se encontraron códigos para recalcular.", "", My.Resources.problema)
             Return
         End If
-        If TB.Rows.Count = 0 Then
+        If TBDet.Rows.Count = 0 Then
+            TimerDetalle.Stop()
             AlertControl1.Show(Me, "Denegado", "No se encontraron códigos para recalcular.", "", My.Resources.problema)
             Return
         End If
@@ -421,9 +428,10 @@ Public Class AuditoriaCosto
                 End If
 
                 ' At most one group is started per tick. The loop stops as soon as HiloAutomatico
-                ' is busy, and later ticks move to the next group.
+                ' is busy or a group's detail walk is still in progress, and later ticks move to
+                ' the next group.
                 For i = 0 To gvPrincipal.DataRowCount - 1
-                    If HiloAutomatico.IsBusy Then
+                    If HiloAutomatico.IsBusy Or contDetAuto <> -1 Then
                         flag_Reproceso = False
                         Exit Sub
                     End If
@@ -463,7 +471,8 @@ Public Class AuditoriaCosto
         Try
             TBDet = AuditoriaCosto_BL.Listar_Detalle(CDate(deFechaInicio.EditValue), CDate(deFechaFin.EditValue), gvPrincipal.GetFocusedRowCellValue("marca"), gvPrincipal.GetFocusedRowCellValue("categoria"), gvPrincipal.GetFocusedRowCellValue("linea"))
         Catch ex As Exception
-            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            TBDet = Nothing
+            ErrorLog("InicioProcesoAutomatico : " & ex.Message)
 
         End Try
 
@@ -525,6 +534,10 @@ Public Class AuditoriaCosto
         bloqueaBotones(True)
         If Msje_Error <> "" Then
             AlertControl1.Show(Me, "Denegado", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", Msje_Error, My.Resources.problema)
+            If gvDetalle.DataRowCount - 1 = contDetAuto Then
+                TimerDetalleAuto.Stop()
+                contDetAuto = -1
+            End If
 
 
         Else
