@@ -65,7 +65,7 @@ Public Class AuditoriaTransferencias
     End Sub
 
     Public Sub eliminar()
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("idpartida") <> Nothing Then
             Dim objeto As New Mensaje_Confirmacion
             objeto.Titulo = "Pregunta"
             objeto.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
