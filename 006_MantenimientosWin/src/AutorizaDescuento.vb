@@ -14,6 +14,7 @@ Public Class AutorizaDescuento
     Public TBAnalizadoHD As New DataTable
     Public TB As New DataTable
     Public PromocionesManualesActivas As List(Of MotorPromociones_BE)
+    Private Aceptado As Boolean
 
 
     Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
@@ -28,6 +29,10 @@ Public Class AutorizaDescuento
 
     Public Sub Salir()
         Me.Close()
+    End Sub
+
+    Private Sub AutorizaDescuento_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If Not Aceptado Then TBAnalizadoHD.Clear()
     End Sub
 
     Private Sub AutorizaDescuento_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -56,10 +61,11 @@ Public Class AutorizaDescuento
         If e.KeyCode = Keys.Enter Then
 
             ' Validando que se haya escrito como en numero
-            If IsNumeric(txtClaveAutorizador.Text) Then
-                ' The designer caps the key at 9 characters, so at most 999,999,999, which fits an
-                ' Integer.
-                TBAnalizadoHD = Venta_BL.AnalizadorHD(CInt(txtClaveAutorizador.Text))
+            Dim Clave As Integer
+            If Integer.TryParse(txtClaveAutorizador.Text, Clave) Then
+                ' The designer caps the key at 9 characters; only whole numbers that fit an
+                ' Integer are taken as a key.
+                TBAnalizadoHD = Venta_BL.AnalizadorHD(Clave)
 
                 For Each item As DataRow In TBAnalizadoHD.Rows
 
@@ -75,6 +81,7 @@ Public Class AutorizaDescuento
 
                 ' No rows means the key matched no analyst.
                 If TBAnalizadoHD.Rows.Count = 0 Then
+                    btnAceptar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                     txtClaveAutorizador.Text = ""
                     txtClaveAutorizador.Focus()
                     AlertControl1.Show(Me, "Clave Incorrecta", "Ingresar Correctamente su Clave de Autorizacion",
@@ -118,7 +125,9 @@ Public Class AutorizaDescuento
             Msg.Mensaje = Mensaje
 
             Msg.ShowDialog()
+            Msg.Dispose()
 
+            Aceptado = True
             Salir()
 
         End If
