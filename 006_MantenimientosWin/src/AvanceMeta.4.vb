@@ -72,46 +72,45 @@ Partial Public Class AvanceMeta
                 ' IIf evaluates both arguments, so the column is read either way; the null test
                 ' only decides which value is kept.
                 m = IIf(IsDBNull(x("meta")), 0, x("meta"))
-                ' A missing sale counts as 1, not 0, so the percentage comes out tiny but
-                ' non-zero; for example, a target of 1000 shows ALCANCE 0.10%.
-                v = IIf(IsDBNull(x("importe")), 1, x("importe"))
+                ' A missing sale counts as 0, so the percentage shows ALCANCE 0.00%.
+                v = IIf(IsDBNull(x("importe")), 0, x("importe"))
                 ' The filter is empty, so this sums the column over every row in TB, not only the
                 ' days up to today. The result is DBNull only when the table has no values in that
                 ' column.
                 ma = IIf(IsDBNull(TB.Compute("sum(meta)", "")), 0, TB.Compute("sum(meta)", ""))
-                va = IIf(IsDBNull(TB.Compute("sum(importe)", "")), 1, TB.Compute("sum(importe)", ""))
+                va = IIf(IsDBNull(TB.Compute("sum(importe)", "")), 0, TB.Compute("sum(importe)", ""))
 
 
                 mc = IIf(IsDBNull(x("meta_MCH")), 0, x("meta_MCH"))
-                vc = IIf(IsDBNull(x("importe_MCH")), 1, x("importe_MCH"))
+                vc = IIf(IsDBNull(x("importe_MCH")), 0, x("importe_MCH"))
                 mac = IIf(IsDBNull(TB.Compute("sum(meta_MCH)", "")), 0, TB.Compute("sum(meta_MCH)", ""))
-                vac = IIf(IsDBNull(TB.Compute("sum(importe_MCH)", "")), 1, TB.Compute("sum(importe_MCH)", ""))
+                vac = IIf(IsDBNull(TB.Compute("sum(importe_MCH)", "")), 0, TB.Compute("sum(importe_MCH)", ""))
 
                 mc_exit = IIf(IsDBNull(x("meta_EXIT")), 0, x("meta_EXIT"))
-                vc_exit = IIf(IsDBNull(x("importe_Exit")), 1, x("importe_Exit"))
+                vc_exit = IIf(IsDBNull(x("importe_Exit")), 0, x("importe_Exit"))
                 mac_exit = IIf(IsDBNull(TB.Compute("sum(meta_EXIT)", "")), 0, TB.Compute("sum(meta_EXIT)", ""))
-                vac_exit = IIf(IsDBNull(TB.Compute("sum(importe_Exit)", "")), 1, TB.Compute("sum(importe_Exit)", ""))
+                vac_exit = IIf(IsDBNull(TB.Compute("sum(importe_Exit)", "")), 0, TB.Compute("sum(importe_Exit)", ""))
 
                 mc_fina = IIf(IsDBNull(x("meta_FINA")), 0, x("meta_FINA"))
-                vc_fina = IIf(IsDBNull(x("importe_FINA")), 1, x("importe_FINA"))
+                vc_fina = IIf(IsDBNull(x("importe_FINA")), 0, x("importe_FINA"))
                 mac_fina = IIf(IsDBNull(TB.Compute("sum(meta_FINA)", "")), 0, TB.Compute("sum(meta_FINA)", ""))
-                vac_fina = IIf(IsDBNull(TB.Compute("sum(importe_FINA)", "")), 1, TB.Compute("sum(importe_FINA)", ""))
+                vac_fina = IIf(IsDBNull(TB.Compute("sum(importe_FINA)", "")), 0, TB.Compute("sum(importe_FINA)", ""))
 
 
                 mc_milk = IIf(IsDBNull(x("meta_MILK")), 0, x("meta_MILK"))
-                vc_milk = IIf(IsDBNull(x("importe_MILK")), 1, x("importe_MILK"))
+                vc_milk = IIf(IsDBNull(x("importe_MILK")), 0, x("importe_MILK"))
                 mac_milk = IIf(IsDBNull(TB.Compute("sum(meta_MILK)", "")), 0, TB.Compute("sum(meta_MILK)", ""))
-                vac_milk = IIf(IsDBNull(TB.Compute("sum(importe_MILK)", "")), 1, TB.Compute("sum(importe_MILK)", ""))
+                vac_milk = IIf(IsDBNull(TB.Compute("sum(importe_MILK)", "")), 0, TB.Compute("sum(importe_MILK)", ""))
 
                 mc_blues = IIf(IsDBNull(x("meta_BLUES")), 0, x("meta_BLUES"))
-                vc_blues = IIf(IsDBNull(x("importe_BLUES")), 1, x("importe_BLUES"))
+                vc_blues = IIf(IsDBNull(x("importe_BLUES")), 0, x("importe_BLUES"))
                 mac_blues = IIf(IsDBNull(TB.Compute("sum(meta_BLUES)", "")), 0, TB.Compute("sum(meta_BLUES)", ""))
-                vac_blues = IIf(IsDBNull(TB.Compute("sum(importe_BLUES)", "")), 1, TB.Compute("sum(importe_BLUES)", ""))
+                vac_blues = IIf(IsDBNull(TB.Compute("sum(importe_BLUES)", "")), 0, TB.Compute("sum(importe_BLUES)", ""))
 
                 mc_korda = IIf(IsDBNull(x("meta_KORDA")), 0, x("meta_KORDA"))
-                vc_korda = IIf(IsDBNull(x("importe_KORDA")), 1, x("importe_KORDA"))
+                vc_korda = IIf(IsDBNull(x("importe_KORDA")), 0, x("importe_KORDA"))
                 mac_korda = IIf(IsDBNull(TB.Compute("sum(meta_KORDA)", "")), 0, TB.Compute("sum(meta_KORDA)", ""))
-                vac_korda = IIf(IsDBNull(TB.Compute("sum(importe_KORDA)", "")), 1, TB.Compute("sum(importe_KORDA)", ""))
+                vac_korda = IIf(IsDBNull(TB.Compute("sum(importe_KORDA)", "")), 0, TB.Compute("sum(importe_KORDA)", ""))
 
                 dia = x("dia_texto")
                 Exit For
