@@ -209,8 +209,8 @@ Public Class AvanceOrden
             End If
         Next
 
-        ' A total of 100 or more also refuses the save.
-        If suma >= 100 Then
+        ' A total over 100 also refuses the save.
+        If suma > 100 Then
             AlertControl1.Show(Me, "Denegado", "La suma del porcentaje de avance sobrepasa el 100%, por favor verifique.", "", My.Resources.problema)
             bandera = True
         End If
