@@ -23,8 +23,9 @@ Partial Class BandejaAprobacionPedidos
         Dim StyleFormatCondition2 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
         Dim StyleFormatCondition3 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
         Dim StyleFormatCondition4 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
+        Me.components = New System.ComponentModel.Container()
         Me.colCodEstado = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar3 = New DevExpress.XtraBars.Bar()
         Me.btnAprobar = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnDesaprobar = New DevExpress.XtraBars.BarLargeButtonItem()
@@ -42,7 +43,7 @@ Partial Class BandejaAprobacionPedidos
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
         Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
-        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
         Me.BackgroundWorker2 = New System.ComponentModel.BackgroundWorker()
         Me.SplitContainerControl1 = New DevExpress.XtraEditors.SplitContainerControl()
@@ -447,7 +448,7 @@ Partial Class BandejaAprobacionPedidos
         Me.GridColumn10.GroupFormat.FormatString = "n4"
         Me.GridColumn10.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.GridColumn10.Name = "GridColumn10"
-        Me.GridColumn10.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "cantidad_atendida", "{0: #,#.0000}")})
+        Me.GridColumn10.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "cantidad", "{0: #,#.0000}")})
         Me.GridColumn10.Visible = True
         Me.GridColumn10.Width = 95
         '
