@@ -27,6 +27,7 @@ Public Class BandejaAprobacionPedidos
     ''' Set only by validarStock, just before approval.
     ''' </summary>
     Private flag_aprobar As Boolean = False
+    Private idpedidoCargado As Object = Nothing
 
     Public Sub actualizar()
         ' RunWorkerAsync throws while the worker is still running, so a second refresh is refused
@@ -99,11 +100,10 @@ Public Class BandejaAprobacionPedidos
         Else
             Me.gcCabecera.DataSource = TB
             Me.gvCabecera.BestFitColumns()
-
-            Me.btnProgreso.Visibility = BarItemVisibility.Never
-            Me.btnAprobar.Enabled = True
-            Me.btnDesaprobar.Enabled = True
         End If
+        Me.btnProgreso.Visibility = BarItemVisibility.Never
+        Me.btnAprobar.Enabled = True
+        Me.btnDesaprobar.Enabled = True
     End Sub
 
     ''' <summary>
@@ -114,7 +114,7 @@ Public Class BandejaAprobacionPedidos
 
         If gvCabecera.GetFocusedRowCellValue("idpedido") > 0 Then
 
-            If TBDet Is Nothing Then
+            If TBDet Is Nothing OrElse Not Object.Equals(idpedidoCargado, gvCabecera.GetFocusedRowCellValue("idpedido")) Then
                 Me.AlertControl1.Show(Me, "Error", "No ha seleccionado ningún pedido", "error", My.Resources.problema)
                 Exit Sub
             End If
@@ -194,10 +194,10 @@ Public Class BandejaAprobacionPedidos
         ' Reset before checking, so the result for a previously viewed order does not carry over.
         flag_aprobar = False
         For Each drr In TBDet.Rows
-            ' flag_aprobar stays False at the first line whose stock is below zero. An order with
+            ' flag_aprobar stays False at the first line whose diferencia is below zero. An order with
             ' no detail rows ends with True. TBDet must already hold the focused order's lines, or
             ' the loop fails on Nothing.
-            If drr("stock") < 0 Then
+            If drr("diferencia") < 0 Then
                 Exit Sub
             End If
         Next
@@ -396,13 +396,14 @@ Public Class BandejaAprobacionPedidos
         Try
 
             TBDet = BLPedidos.traerDetallePorId(gvCabecera.GetFocusedRowCellValue("idpedido"))
+            Dim TBStockDet As DataTable
 
             ' Same stock-source rule as the list load: "M" only when the focused order has a
             ' nonzero IDORDER.
             If IIf(IsDBNull(gvCabecera.GetFocusedRowCellValue("IDORDER")), 0, gvCabecera.GetFocusedRowCellValue("IDORDER")) = 0 Then
-                TBStock = BLKardex.StockActual(, 0)
+                TBStockDet = BLKardex.StockActual(, 0)
             Else
-                TBStock = BLKardex.StockActual("M", 0)
+                TBStockDet = BLKardex.StockActual("M", 0)
             End If
 
 
@@ -430,7 +431,7 @@ Public Class BandejaAprobacionPedidos
                     Next
                 Else
 
-                    Dim arrRows As DataRow() = TBStock.Select(("codigo_producto='" & dr("codigo_producto") & "'"))
+                    Dim arrRows As DataRow() = TBStockDet.Select(("codigo_producto='" & dr("codigo_producto") & "'"))
                     For Each currentRow As DataRow In arrRows
                         dr("stock") = currentRow("cantidad") + dr("cantidad")
                     Next
@@ -439,8 +440,9 @@ Public Class BandejaAprobacionPedidos
             Next
            
         Catch ex As Exception
-            ' The message is kept for VerDetalleFin. TBDet may be partly filled when this runs.
+            ' The message is kept for VerDetalleFin. TBDet is cleared so a partly filled table is not used.
             msg_error = ex.Message
+            TBDet = Nothing
         End Try
     End Sub
     Public Sub VerDetalleFin()
@@ -457,6 +459,7 @@ Public Class BandejaAprobacionPedidos
 
             Me.gcDetalle.DataSource = TBDet
             Me.gvDetalle.BestFitColumns()
+            idpedidoCargado = gvCabecera.GetFocusedRowCellValue("idpedido")
 
         End If
     End Sub

@@ -283,8 +283,12 @@ Public Class ComercialTests
 
     <Fact>
     Public Sub BandejaDeAprobacionMuestraLasLineasDelPedidoConSuStock()
-        Dim BE As New Pedidos_BE With {.IDPERSONA = 3, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IMPORTE_TOTAL = 118,
-            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118}})}
+        ' A product of its own, with no stock.
+        Dim sinStock = "BA" & Now.Ticks
+        Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_estado) VALUES (@p, @p, '01', '01')", "@p", sinStock)
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 3, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IMPORTE_TOTAL = 295,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118},
+            New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = sinStock, .CANTIDAD = 3, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 177}})}
         Assert.True(New Pedidos_BL().nuevo(BE))
         Try
             Using pantalla As New BandejaAprobacionPedidos
@@ -295,10 +299,15 @@ Public Class ComercialTests
                 Dim linea = CType(Campo(pantalla, "TBDet"), DataTable).Rows(0)
                 Dim stock = New Kardex_BL().StockActual("", 0).Select("codigo_producto = '1000100001'").Single()("cantidad")
                 Assert.Equal(CInt(stock) + 2, linea("stock"))
+                ' The 3 units asked of the product with no stock exceed it: the order cannot be approved.
+                Assert.Equal(-3, CType(Campo(pantalla, "TBDet"), DataTable).Rows(1)("diferencia"))
+                pantalla.validarStock()
+                Assert.False(CBool(Campo(pantalla, "flag_aprobar")))
             End Using
         Finally
             Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
             Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = @p", "@p", sinStock)
         End Try
     End Sub
 
