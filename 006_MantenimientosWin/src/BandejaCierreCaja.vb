@@ -30,6 +30,8 @@ Public Class BandejaCierreCaja
     Dim TB_Precio As New DataTable
     Dim TB_Dscto As New DataTable
     Dim fechaIni, fechaFin As Date
+    Dim busquedaCorporativo As Boolean
+    Dim valorCaja As Object
     Dim Msje_Error As String
 
     Dim Cadena, Codigo_Banco, Cuenta_Banco As String
@@ -142,7 +144,7 @@ Public Class BandejaCierreCaja
             ' form field and is not reset here. If module 30 finds no match, ItemIndex becomes -1,
             ' no row is selected, and the lookup shows its null text.
             If Contador = 0 And i > 0 Then
-                cbCaja.ItemIndex = i
+                cbCaja.ItemIndex = i - 1
             Else
                 cbCaja.ItemIndex = Contador - 1
             End If
@@ -202,7 +204,11 @@ Public Class BandejaCierreCaja
     Sub Buscar()
         fechaIni = deFechaInicio.EditValue
         fechaFin = deFechaFin.EditValue
+        busquedaCorporativo = chkCorporativo.Checked
+        valorCaja = cbCaja.EditValue
 
+        btnActualizar.Enabled = False
+        chkCorporativo.Enabled = False
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         BackgroundWorker1.RunWorkerAsync()
     End Sub
@@ -212,25 +218,23 @@ Public Class BandejaCierreCaja
     ''' Buscar_Fin reads both when the worker completes.
     ''' </summary>
     Sub Buscar_Inicio()
-        fechaIni = deFechaInicio.EditValue
-        fechaFin = deFechaFin.EditValue
 
         Msje_Error = ""
         Dim Fila As DataRow
         Try
 
             ' A blank filter lists closings for every company.
-            If chkCorporativo.Checked = True Then
+            If busquedaCorporativo = True Then
                 TB = CierreCaja_BL.Listar_Todos_Cabecera(fechaIni, fechaFin, " ")
             Else
                 ' Only the row whose indice equals the selected value builds the filter.
                 For Each Fila In TablaCaja.Rows
-                    If Fila("indice") = cbCaja.EditValue Then
+                    If Fila("indice") = valorCaja Then
                         Select Case idmodulo
                             Case 26
                                 ' In module 26, indice 0 means a company-wide listing for the
                                 ' configured company code.
-                                If cbCaja.EditValue = 0 Then
+                                If valorCaja = 0 Then
                                     TB = CierreCaja_BL.Listar_Todos_Cabecera(fechaIni, fechaFin, " and A.IDEMPRESA='" & ConfigurationManager.AppSettings("codigo_empresa") & "'  ")
                                 Else
                                     TB = CierreCaja_BL.Listar_Todos_Cabecera(fechaIni, fechaFin, " and A.IDEMPRESA='" & Fila("idempresa") & "'AND A.IDSUCURSAL='" & Fila("idsucursal") & "'  AND A.CUENTA_BANCO='" & Fila("cuenta_banco") & "' ")
@@ -255,7 +259,7 @@ Public Class BandejaCierreCaja
     ''' </summary>
     Sub Buscar_Fin()
         btnActualizar.Enabled = True
-        btnActualizar.Enabled = True
+        chkCorporativo.Enabled = True
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
 
         If Msje_Error <> "" Then
