@@ -92,21 +92,21 @@ Public Class BandejaColasPedidos
         Try
             If ConfigurationManager.AppSettings("Estado_Ejecucion_Colas") Then
 
-                Me.EstadoBandeja.Caption = "Bandeja Estado : ON LINE"
+                MostrarEstado("Bandeja Estado : ON LINE")
 
                 '  PEDIDOS 	
                 ' LIBERA 
                 Try
                     LiberarMemoria.Liberar()
                 Catch ex As Exception
-                    Me.AlertControl1.Show(Me, CStr("Error"), CStr("Revisar Cola = pedidos_down" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
+                    MostrarAlerta(CStr("Error"), CStr("Revisar Cola = pedidos_down" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
                 End Try
 
                 ' GUIAS
                 Try
                     ' Guide and goods-receipt rows are read in one table, sorted by order,
                     ' sequence and group, so pairing happens in memory without another query.
-                    TB = BL.Listar_Todos("", 1, "IDORDER=883464 and MAQUINA='DESKTOP-DEMO01.example' AND a.estado='09' and a.idqueue=1 and [group] is not null and a.queue In('guias_slx" + General.PrefijoColas + "','parte_entrada_slx" + General.PrefijoColas + "') ", " idorder asc, secuencial asc, [group] asc ")
+                    TB = BL.Listar_Todos("", 1, "a.estado='09' and a.idqueue=1 and [group] is not null and a.queue In('guias_slx" + General.PrefijoColas + "','parte_entrada_slx" + General.PrefijoColas + "') ", " idorder asc, secuencial asc, [group] asc ")
 
                     Dim i As Integer = 0
 
@@ -148,7 +148,7 @@ Public Class BandejaColasPedidos
                                             ' guide's Select within this pass.
                                             drp("estado") = "42"
                                         Catch ex As Exception
-                                            Me.AlertControl1.Show(Me, CStr("Error"), CStr("Revisar Cola = guias_slx" + General.PrefijoColas + " : " & dr.Item("secuencial") & " y parte_entrada_slx" & General.PrefijoColas & " : " & drp.Item("secuencial")), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
+                                            MostrarAlerta(CStr("Error"), CStr("Revisar Cola = guias_slx" + General.PrefijoColas + " : " & dr.Item("secuencial") & " y parte_entrada_slx" & General.PrefijoColas & " : " & drp.Item("secuencial")), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
                                         End Try
                                     End If
                                 End If
@@ -157,7 +157,7 @@ Public Class BandejaColasPedidos
                         End If
                     Next
                 Catch ex As Exception
-                    Me.AlertControl1.Show(Me, CStr("Error"), CStr("Revisar Cola = guias_slx" + General.PrefijoColas + " y parte_entrada_slx" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
+                    MostrarAlerta(CStr("Error"), CStr("Revisar Cola = guias_slx" + General.PrefijoColas + " y parte_entrada_slx" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
                 End Try
                 Try
                     'Trae Cabeceras Que no este eliminados	
@@ -174,11 +174,11 @@ Public Class BandejaColasPedidos
                             ' Si se Enviaron 	elimina la Cabecera Actualizar a Eliminado	
                             Kardex_BL.ActualizarLogTxtCabecera(dr("idtxt"))
                         Catch ex As Exception
-                            Me.AlertControl1.Show(Me, CStr("Error"), CStr("Revisar Cola = cruce_saldos_up" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
+                            MostrarAlerta(CStr("Error"), CStr("Revisar Cola = cruce_saldos_up" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
                         End Try
                     Next
                 Catch ex As Exception
-                    Me.AlertControl1.Show(Me, CStr("Error"), CStr("Revisar Cola = cruce_saldos_up" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
+                    MostrarAlerta(CStr("Error"), CStr("Revisar Cola = cruce_saldos_up" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
                 End Try
 
                 Try
@@ -199,14 +199,14 @@ Public Class BandejaColasPedidos
                             ' Si se Enviaron 	elimina la Cabecera Actualizar a Eliminado	
                             Kardex_BL.ActualizarReposicionesParaEnviarColas(dr("IDREPOSICION"))
                         Catch ex As Exception
-                            Me.AlertControl1.Show(Me, CStr("Error"), CStr("Revisar Cola = cruce_saldos_up" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
+                            MostrarAlerta(CStr("Error"), CStr("Revisar Cola = cruce_saldos_up" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
                         End Try
                     Next
 
                     LiberarMemoria.Liberar()
 
                 Catch ex As Exception
-                    Me.AlertControl1.Show(Me, CStr("Error"), CStr("Revisar Cola = cruce_saldos_up" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
+                    MostrarAlerta(CStr("Error"), CStr("Revisar Cola = cruce_saldos_up" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
                 End Try
 
                 '
@@ -222,17 +222,17 @@ Public Class BandejaColasPedidos
                             ' the next tick.
                             BandejaColas_BL.Actualizar(dr("secuencial"), "42", "1")
                         Catch ex As Exception
-                            Me.AlertControl1.Show(Me, CStr("Error"), CStr("Revisar Reenvio de Colas " & dr("queue") & " : " & dr("secuencial")), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
+                            MostrarAlerta(CStr("Error"), CStr("Revisar Reenvio de Colas " & dr("queue") & " : " & dr("secuencial")), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
                         End Try
                     Next
                     ' Libera Memoria
                     LiberarMemoria.Liberar()
                 Catch ex As Exception
-                    Me.AlertControl1.Show(Me, CStr("Error"), CStr("Revisar Reenvio de Colas" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
+                    MostrarAlerta(CStr("Error"), CStr("Revisar Reenvio de Colas" + General.PrefijoColas), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
                 End Try
 
             Else
-                Me.EstadoBandeja.Caption = "Bandeja Estado: OFF LINE"
+                MostrarEstado("Bandeja Estado: OFF LINE")
             End If
 
             ' This runs whether the tray is on or off line, so the grid always shows the newest
@@ -242,9 +242,25 @@ Public Class BandejaColasPedidos
             ' Libera Memoria
             LiberarMemoria.Liberar()
         Catch ex As Exception
-
+            MostrarAlerta(CStr("Error"), CStr("Comuniquese con el Departamento de Soporte Tecnico del Sistema"), CStr(ex.Message), CType(My.Resources.problema, System.Drawing.Image))
         End Try
 
+    End Sub
+
+    Private Sub MostrarAlerta(ByVal titulo As String, ByVal texto As String, ByVal detalle As String, ByVal imagen As System.Drawing.Image)
+        If Me.InvokeRequired Then
+            Me.Invoke(New Action(Of String, String, String, System.Drawing.Image)(AddressOf MostrarAlerta), titulo, texto, detalle, imagen)
+        Else
+            Me.AlertControl1.Show(Me, titulo, texto, detalle, imagen)
+        End If
+    End Sub
+
+    Private Sub MostrarEstado(ByVal texto As String)
+        If Me.InvokeRequired Then
+            Me.Invoke(New Action(Of String)(AddressOf MostrarEstado), texto)
+        Else
+            Me.EstadoBandeja.Caption = texto
+        End If
     End Sub
 
 
