@@ -75,7 +75,7 @@ Public Class BandejaColasPedidosEC
             Dim estEjecColas = System.Configuration.ConfigurationManager.AppSettings("Estado_Ejecucion_Colas")
             ' The setting text is converted to Boolean, so it must read True or False.
             If estEjecColas Then
-                EstadoBandeja.Caption = "Bandeja Estado : ON LINE"
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() EstadoBandeja.Caption = "Bandeja Estado : ON LINE"))
                 'Listado de colas que se van a procesar.
                 TbListaColasActivas = BandejaColas_BL.Listar_Nombres_Colas_Activas()
                 For Each di As DataRow In TbListaColasActivas.Rows
@@ -103,7 +103,7 @@ Public Class BandejaColasPedidosEC
                                     Catch ex As Exception
                                         ' A failed order is reported with its queue and
                                         ' secuencial, and the loop goes on to the next row.
-                                        AlertControl1.Show(Me, "Error", "Revisar Cola = " & di("queue") & " : " & dr("secuencial"), ex.Message, My.Resources.problema)
+                                        Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() AlertControl1.Show(Me, "Error", "Revisar Cola = " & di("queue") & " : " & dr("secuencial"), ex.Message, My.Resources.problema)))
                                     End Try
                                 End If
                             End If
@@ -111,17 +111,18 @@ Public Class BandejaColasPedidosEC
                         'Liberamos los objetos
                         Utilitarios.LiberarMemoria.Liberar()
                     Catch ex As Exception
-                        AlertControl1.Show(Me, "Error", "Revisar Cola = " & di("queue") & TelviZo.BusinessEntities.General.PrefijoColas, ex.Message, My.Resources.problema)
+                        Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() AlertControl1.Show(Me, "Error", "Revisar Cola = " & di("queue") & TelviZo.BusinessEntities.General.PrefijoColas, ex.Message, My.Resources.problema)))
                     End Try
                 Next
             Else
-                EstadoBandeja.Caption = "Bandeja Estado: OFF LINE"
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() EstadoBandeja.Caption = "Bandeja Estado: OFF LINE"))
             End If
 
             TB = BandejaColas_BL.Listar_Todos("top 10", 0, " [queue] like '%eco_shopify%' or [queue] like '%eco_vtex%'", " secuencial desc, [group] desc ")
             'Liberamos los objetos
             Utilitarios.LiberarMemoria.Liberar()
         Catch ex As Exception
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)))
         End Try
     End Sub
 
