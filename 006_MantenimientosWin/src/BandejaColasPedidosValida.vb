@@ -107,16 +107,16 @@ Public Class BandejaColasPedidosValida
 
             If ConfigurationManager.AppSettings("Estado_Ejecucion_Colas") Then
 
-                EstadoBandeja.Caption = "Bandeja Estado : ON LINE"
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() EstadoBandeja.Caption = "Bandeja Estado : ON LINE"))
                 Try
 
                     LiberarMemoria.Liberar()
                 Catch ex As Exception
                     MessageBox.Show("Metodo: Colas Listar Todos : " & ex.Message)
-                    AlertControl1.Show(Me, "Error", "Revisar Cola = " & "venta_asincrona_slx" & General.PrefijoColas, ex.Message, My.Resources.problema)
+                    Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() AlertControl1.Show(Me, "Error", "Revisar Cola = " & "venta_asincrona_slx" & General.PrefijoColas, ex.Message, My.Resources.problema)))
                 End Try
             Else
-                EstadoBandeja.Caption = "Bandeja Estado: OFF LINE"
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() EstadoBandeja.Caption = "Bandeja Estado: OFF LINE"))
             End If
 
 
@@ -128,7 +128,7 @@ Public Class BandejaColasPedidosValida
             LiberarMemoria.Liberar()
 
         Catch ex As Exception
-            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)))
         End Try
     End Sub
 
@@ -165,6 +165,7 @@ Public Class BandejaColasPedidosValida
         End If
         ' ActualizarFin hides this marquee again.
         BarEditItem3.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        BackgroundWorker1.RunWorkerAsync()
 
     End Sub
 #End Region
