@@ -13,6 +13,7 @@ Public Class BandejaDesaprobacionOC
     Dim TBDet As DataTable
     Dim msg_error As String
     Dim msje_error As String
+    Dim fechaIni, fechaFin As Object
 
     Public Sub actualizar()
         ' RunWorkerAsync throws while the worker is busy, so a second query is refused here.
@@ -29,6 +30,8 @@ Public Class BandejaDesaprobacionOC
             ' reloading.
             gcDetalle.DataSource = Nothing
             gvDetalle.RefreshData()
+            fechaIni = deFechaInicio.EditValue
+            fechaFin = deFechaFin.EditValue
             BackgroundWorker1.RunWorkerAsync()
         End If
     End Sub
@@ -39,12 +42,12 @@ Public Class BandejaDesaprobacionOC
     Public Sub inicio()
         Try
             visor()
-            actualizar()
             personaliza()
             cbUM.DataSource = TelviZo.BusinessLogic.Unidad_Medida_BL.ListaCB()
             ' The default range runs from the first day of the current month to now.
             deFechaInicio.EditValue = New Date(Now.Year, Now.Month, 1)
             deFechaFin.EditValue = Now()
+            actualizar()
             ' colProyecto is hidden in the designer and shown only when flag_proyectoOC is "S".
             If System.Configuration.ConfigurationManager.AppSettings("flag_proyectoOC") = "S" Then
                 colProyecto.Visible = True
@@ -72,7 +75,7 @@ Public Class BandejaDesaprobacionOC
         Try
             ' If this call throws, TB keeps the table from the last successful load, and
             ' RunWorkerCompleted binds that one again.
-            TB = Compra_Orden_BL.desaprobacionesMultiplesPorUsuario(System.Configuration.ConfigurationManager.AppSettings("usuario_id"), "013", CDate(deFechaInicio.EditValue), CDate(deFechaFin.EditValue))
+            TB = Compra_Orden_BL.desaprobacionesMultiplesPorUsuario(System.Configuration.ConfigurationManager.AppSettings("usuario_id"), "013", CDate(fechaIni), CDate(fechaFin))
             If (General.CredencialSistema = General.eCredencial.SyreNia) Then
                 For Each registro As DataRow In TB.Rows
                     ' Under the SyreNia credential, amounts are shown without tax. For example,
@@ -93,6 +96,9 @@ Public Class BandejaDesaprobacionOC
         ' here rather than in DoWork.
         gcCabecera.DataSource = TB
         gvCabecera.BestFitColumns()
+        If (msje_error <> "") Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msje_error, My.Resources.problema)
+        End If
         btnProgreso.Visibility = BarItemVisibility.Never
         btnAprobar.Enabled = True
         btnDesaprobar.Enabled = True
