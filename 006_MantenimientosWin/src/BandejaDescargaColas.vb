@@ -262,9 +262,9 @@ Public Class BandejaDescargaColas
         Try
 
             If (ConfigurationManager.AppSettings("Estado_Ejecucion_Colas") = True) Then
-                EstadoBandeja.Caption = "Bandeja Estado : ON LINE"
+                EnHiloUI(Sub() EstadoBandeja.Caption = "Bandeja Estado : ON LINE")
             Else
-                EstadoBandeja.Caption = "Bandeja Estado: OFF LINE"
+                EnHiloUI(Sub() EstadoBandeja.Caption = "Bandeja Estado: OFF LINE")
             End If
             ' Runs on the BackgroundWorker thread when called from DoWork, so only TB is replaced
             ' here. The grid is rebound on the UI thread in ActualizarFin. Only entries with
@@ -272,9 +272,17 @@ Public Class BandejaDescargaColas
             TB = BandejaColas_BL.Listar_Todos("top 500", 0, " a.estado='09'", " secuencial desc, [group] desc ")
             Utilitarios.LiberarMemoria.Liberar()
         Catch ex As Exception
-            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            EnHiloUI(Sub() AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema))
         End Try
 
+    End Sub
+
+    Private Sub EnHiloUI(accion As Action)
+        If Me.InvokeRequired Then
+            Me.Invoke(accion)
+        Else
+            accion()
+        End If
     End Sub
 
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
