@@ -71,6 +71,9 @@ Public Class BindCard
 
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then
+            Exit Sub
+        End If
         CargarDatos_Fin()
     End Sub
 
@@ -138,9 +141,9 @@ Public Class BindCard
                 colCostoSalida.Visible = True
                 colCostoFinal.Visible = True
                 colCostoInicial.VisibleIndex = 11
-                colCostoEntrada.VisibleIndex = 11
-                colCostoSalida.VisibleIndex = 12
-                colCostoFinal.VisibleIndex = 13
+                colCostoEntrada.VisibleIndex = 12
+                colCostoSalida.VisibleIndex = 13
+                colCostoFinal.VisibleIndex = 14
             End If
             personaliza()
 
@@ -349,8 +352,8 @@ Public Class BindCard
                 row.Item("empresa_telefono") = System.Configuration.ConfigurationManager.AppSettings("telefono_empresa")
                 row.Item("empresa_direccion") = System.Configuration.ConfigurationManager.AppSettings("direccion_empresa")
                 row.Item("empresa_logo") = be.Logo
-                row.Item("fecha_inicio") = deDesde.EditValue
-                row.Item("fecha_fin") = deHasta.EditValue
+                row.Item("fecha_inicio") = desde
+                row.Item("fecha_fin") = hasta
 
             Next
             dt.AcceptChanges()
