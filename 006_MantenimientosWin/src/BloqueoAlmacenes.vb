@@ -38,9 +38,9 @@ Public Class BloqueoAlmacenes
         ' Double-click editing also passes through here, so hiding btnEditar turns off both ways
         ' of editing.
         If btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then
-            If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+            If gvPrincipal.GetFocusedRowCellValue("idpartida") <> Nothing Then
                 Dim sistema As New CriteriosExteriorEdit
-                sistema.Id = gvPrincipal.GetFocusedRowCellValue("")
+                sistema.Id = gvPrincipal.GetFocusedRowCellValue("idpartida")
                 sistema.ShowDialog()
                 If sistema.Tag = "1" Then
                     Me.actualizar()
@@ -68,7 +68,7 @@ Public Class BloqueoAlmacenes
         End If
     End Sub
     Public Sub eliminar()
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("idpartida") <> Nothing Then
             Dim objMen As New Mensaje_Confirmacion
             objMen.Titulo = "Pregunta"
             objMen.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
