@@ -34,9 +34,9 @@ Public Class BloqueosMacAddress
     Public Sub editar()
         ' Also reached by double-clicking the grid, so this check guards both entry points.
         If btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then
-            If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+            If gvPrincipal.GetFocusedRowCellValue("idmac") <> Nothing Then
                 Dim PE As New BloqueosMacAddressEdit
-                PE.Id = CInt(gvPrincipal.GetFocusedRowCellValue(""))
+                PE.Id = CInt(gvPrincipal.GetFocusedRowCellValue("idmac"))
                 PE.ShowDialog()
                 If PE.Tag = "1" Then
                     actualizar()
@@ -69,13 +69,13 @@ Public Class BloqueosMacAddress
     End Sub
 
     Public Sub eliminar()
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("idmac") <> Nothing Then
             Dim PE As New Mensaje_Confirmacion
             PE.Titulo = "Pregunta"
             PE.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
             PE.ShowDialog()
             If PE.Respuesta Then
-                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idpartida")) Then
+                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idmac")) Then
 
                     AlertControl1.Show(Me, "Éxito", "Se elimino el registro.", "", My.Resources.accept)
                     actualizar()
