@@ -82,17 +82,6 @@ Public Class BuscarDocumentosVentas
             End If
 
             TB = Help_Desk_BL.ListaCabecera(fechaIni, fechaFin, filtroSucursales, Val(cboClientes.Codigo))
-
-            'colorea los campos en la grilla
-            For Each campo As DevExpress.XtraGrid.Columns.GridColumn In gvVentasCabecera.Columns
-                ' ApplyToRow paints the whole header row red when IMPORTE TOTAL is below zero.
-                If campo.FieldName = "IMPORTE TOTAL" Then
-                    Dim formatoCondicionalValores As New DevExpress.XtraGrid.StyleFormatCondition(DevExpress.XtraGrid.FormatConditionEnum.Less, campo, DBNull.Value, 0)
-                    formatoCondicionalValores.Appearance.ForeColor = Color.Red
-                    formatoCondicionalValores.ApplyToRow = True
-                    gvVentasCabecera.FormatConditions.Add(formatoCondicionalValores)
-                End If
-            Next
         Catch ex As Exception
             ' The error is kept for hilo_fin, which shows it on the UI thread after the worker
             ' completes.
@@ -131,6 +120,18 @@ Public Class BuscarDocumentosVentas
         Else
             TB.AcceptChanges()
             gcVentasCabecera.DataSource = TB
+
+            'colorea los campos en la grilla
+            gvVentasCabecera.FormatConditions.Clear()
+            For Each campo As DevExpress.XtraGrid.Columns.GridColumn In gvVentasCabecera.Columns
+                ' ApplyToRow paints the whole header row red when IMPORTE TOTAL is below zero.
+                If campo.FieldName = "IMPORTE TOTAL" Then
+                    Dim formatoCondicionalValores As New DevExpress.XtraGrid.StyleFormatCondition(DevExpress.XtraGrid.FormatConditionEnum.Less, campo, DBNull.Value, 0)
+                    formatoCondicionalValores.Appearance.ForeColor = Color.Red
+                    formatoCondicionalValores.ApplyToRow = True
+                    gvVentasCabecera.FormatConditions.Add(formatoCondicionalValores)
+                End If
+            Next
             ' This relies on the column order returned by ListaCabecera. The first column is
             ' hidden and the next two are pinned left.
             gvVentasCabecera.Columns(0).Visible = False
@@ -165,7 +166,7 @@ Public Class BuscarDocumentosVentas
             Next
             For Each fila1 As DataRow In TB.Rows
                 Console.WriteLine(fila1("idempresa"))
-                If InStr(empresas, CStr(fila1("idempresa"))) = 0 Then
+                If InStr("," & empresas, "," & CStr(fila1("idempresa")) & ",") = 0 Then
                     empresas += fila1("idempresa") & ","
                 End If
             Next
@@ -180,10 +181,10 @@ Public Class BuscarDocumentosVentas
     End Sub
 
     Sub editar(ByVal idtransaccion As String)
-        TB = Help_Desk_BL.ListarDetalleVenta(idtransaccion, Nothing)
+        TBDetalle = Help_Desk_BL.ListarDetalleVenta(idtransaccion, Nothing)
         gcVentasDetalle.DataSource = vbNull
         gvVentasDetalle.Columns.Clear()
-        gcVentasDetalle.DataSource = TB
+        gcVentasDetalle.DataSource = TBDetalle
         ' The first detail column is hidden, matching the header grid.
         gvVentasDetalle.Columns(0).Visible = False
         gvVentasDetalle.BestFitColumns()
