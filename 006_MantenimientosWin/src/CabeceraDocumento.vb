@@ -250,7 +250,9 @@ Public Class CabeceraDocumento
                 txtNumero_documento.EditValue = TelviZo.BusinessLogic.Almacen_BL.Obtener_Numero_Documento("S", Val(busAlmacen.EditValue))
             Case "040"
                 TBDocumento = TelviZo.BusinessLogic.SeriesDocumento_BL.buscaCorrelativoPorDocumentoPorSerie(_codigo_documento, cboSeries.EditValue, 0)
-                txtNumero_documento.EditValue = Val(TBDocumento.Rows(0).Item("numero_actual")) + 1
+                If TBDocumento.Rows.Count > 0 Then
+                    txtNumero_documento.EditValue = Val(TBDocumento.Rows(0).Item("numero_actual")) + 1
+                End If
         End Select
 
     End Sub
@@ -296,7 +298,7 @@ Public Class CabeceraDocumento
             Else
                 ' Reads the first row of the chosen document. When flag_notacredito is 'S', the
                 ' exchange rate and IGV are left as they are.
-                If busDocumento.Tabla.Rows(0).Item("flag_notacredito") <> "S" Then
+                If busDocumento.Tabla.Rows(0).Item("flag_notacredito").ToString() <> "S" Then
                     Tipo_Cambio("02", CType(deFechaEmision.EditValue, Date))
                     Tasa_IGV(CType(deFechaEmision.EditValue, Date).Year, CType(deFechaEmision.EditValue, Date).Month)
                 End If
@@ -336,6 +338,7 @@ Public Class CabeceraDocumento
         Idmovimiento = busMovimiento.Codigo
         Idpersona = cboAuxiliar.Codigo
         Glosa = txtObs.EditValue
+        Impuesto = IGV
         ' Customer details come from the first row of cboAuxiliar.Tabla. A DBNull field becomes
         ' "".
         Direccion = IIf(IsDBNull(cboAuxiliar.Tabla.Rows(0).Item("direccion")) = True, "", cboAuxiliar.Tabla.Rows(0).Item("direccion"))
