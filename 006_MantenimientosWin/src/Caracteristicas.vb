@@ -140,7 +140,7 @@ Public Class Caracteristicas
                     Dim codigo As String = BLCaracterisicas.buscarCaracteristicaEnItems(CInt(GridView2.GetFocusedRowCellValue("idcaracteristica")))
 
                     If codigo <> "" Then
-                        AlertControl1.Show(Me, "Denegado", "Se encontro la caracteristica en el Item : " & codigo & ".", "", My.Resources.Resources.accept)
+                        AlertControl1.Show(Me, "Denegado", "Se encontro la caracteristica en el Item : " & codigo & ".", "", My.Resources.Resources.problema)
                         Exit Sub
                     End If
 
@@ -192,6 +192,8 @@ Public Class Caracteristicas
 
     Private Sub btnEditar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEditar.ItemClick
 
+        ' With no characteristic chosen, Codigo is empty or zero and no form opens.
+        If Val(cboCaracteristica.Codigo) = 0 Then Exit Sub
         Dim frm As New CaracteristicasItemEdit
         frm.Idcaracteristica = CInt(cboCaracteristica.Codigo)
         frm.Iditem = CInt(gvItems.GetFocusedRowCellValue("iditem"))
