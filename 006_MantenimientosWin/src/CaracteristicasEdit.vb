@@ -22,13 +22,15 @@ Public Class CaracteristicasEdit
             BE.Codigo_estado = chkEstado.EditValue
             If BLCaracterisiticas.nuevaCaracteristica(BE) Then
                 AlertControl1.Show(Me, "Éxito", "Se guardo la caracteristica.", "", My.Resources.accept)
+                ' Tag 1 marks a close through Aceptar; Salir leaves Tag unset.
+                Me.Tag = 1
+                Me.Close()
+            Else
+                AlertControl1.Show(Me, "Error", "No se pudo guardar la caracteristica.", "", My.Resources.problema)
             End If
-            ' Tag 1 marks a close through Aceptar; Salir leaves Tag unset.
-            Me.Tag = 1
-            Me.Close()
 
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "No se pudo guardar la caracteristica: " & ex.Message, "", My.Resources.problema)
         End Try
 
     End Sub
