@@ -22,6 +22,7 @@ Public Class CaracteristicasItemEdit
             txtDescripcionCaracteristica.EditValue = DescripcionCaracteristica
             txtDescripcion.EditValue = BE.item
             txtAbreviado.EditValue = BE.abreviado
+            chkEstado.EditValue = BE.Codigo_estado
         End If
 
     End Sub
