@@ -33,9 +33,9 @@ Partial Public Class CierreCaja
             ' fechaIni.Date has its time cleared to midnight. VB string conversion of a midnight
             ' Date prints only the date, so the range reads as two plain dates.
             Cadena = Cadena & TelviZo.BusinessEntities.Definiciones.Centrar_Impresion("DEL " & fechaIni.Date & " AL " & fechaFin.Date, CShort(Ancho)) & vbCrLf
-            ' The "hh" format is the 12-hour clock with no AM/PM marker, so 14:05 prints as 02:05.
-            ' The document lines below use "HH", which is 24-hour.
-            Cadena = Cadena & TelviZo.BusinessEntities.Definiciones.Centrar_Impresion("FECHA DE IMPRESION: " & Format(Now, "dd/MM/yyyy hh:mm:ss"), CShort(Ancho)) & vbCrLf
+            ' The "HH" format is the 24-hour clock, so 14:05 prints as 14:05.
+            ' The document lines below also use "HH", which is 24-hour.
+            Cadena = Cadena & TelviZo.BusinessEntities.Definiciones.Centrar_Impresion("FECHA DE IMPRESION: " & Format(Now, "dd/MM/yyyy HH:mm:ss"), CShort(Ancho)) & vbCrLf
             Cadena = Cadena & StrDup(Ancho, "=") & vbCrLf
 
             ' The literal is already 20 characters long, so PadLeft(20) adds nothing. The 20/8/8
