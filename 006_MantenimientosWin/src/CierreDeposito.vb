@@ -355,8 +355,8 @@ Public Class CierreDeposito
             Next
             ' This drops the trailing ", ". For example, "d1, d2, " becomes "d1, d2".
             liberado = liberado.Substring(0, liberado.Length - 2)
-            Me.Close()
             AlertControl1.Show(Me, "Liberacion de Cierre Caja", "Se Aperturo nuevamente los Cierre Caja de las Fechas " & liberado, "Ok", My.Resources.ok)
+            Me.Close()
         Else
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", "Error de Impresion", My.Resources.problema)
         End If
@@ -374,8 +374,8 @@ Public Class CierreDeposito
                 mensaje = mensaje & datarow("FECHA_CIERRE") & ", "
             Next
             mensaje = mensaje.Substring(0, mensaje.Length - 2)
-            Me.Close()
             AlertControl1.Show(Me, "Modificacion Fecha Depostio del Cierre Caja", "Se Modifico la Fecha de Deposito del Cierre Caja del " & mensaje, "Ok", My.Resources.ok)
+            Me.Close()
         Else
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", "Error de Impresion", My.Resources.problema)
         End If
