@@ -166,6 +166,7 @@ Public Class CierreDepositoMasivo
         Dim mDataRow As DataRow
 
         For Each mDataRow In TBDetalleADepositar.Rows
+            If mDataRow.Item("SELECCION").ToString <> "SI" Then Continue For
             mDataRow.Item("FECHA_DEPOSITO") = cboFechaDeposito.EditValue
             ' Only rows with a non-zero soles amount get the soles account and operation data.
             ' Other rows keep what they had.
@@ -188,9 +189,6 @@ Public Class CierreDepositoMasivo
         If CierreCaja_BL.NuevoMasivo(TBDetalleADepositar) = True Then
             AlertControl1.Show(Me, "Nuevo Registro", "Se grabo el deposito con fecha " & Definiciones.MiFecha(cboFechaDeposito.EditValue), "Ok", My.Resources.ok)
 
-            Dim FRCierreCaja As New BandejaCierreCaja
-            FRCierreCaja.Focus()
-            FRCierreCaja.Buscar()
             Salir()
         Else
             AlertControl1.Show(Me, "Error", "No se grabo el registro", "error", My.Resources.problema)
@@ -297,8 +295,8 @@ Public Class CierreDepositoMasivo
 
     Private Sub btnLiberar_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnLiberar.ItemClick
         If CierreCaja_BL.Actualizar(FECHA_CIERRE, IDEMPRESA, IDSUCURSAL, CODIGO_BANCO, CUENTA_BANCO) = True Then
-            Close()
             AlertControl1.Show(Me, "Liberacion de Cierre Caja", "Se Aperturo nuevamente el Cierre Caja de la Fecha " & FECHA_CIERRE, "Ok", My.Resources.ok)
+            Close()
         Else
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", "Error de Impresion", My.Resources.problema)
         End If
