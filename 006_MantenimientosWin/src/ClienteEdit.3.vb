@@ -263,7 +263,7 @@ Salir:
     ''' <summary>
     ''' Returns 0 when the check passes or is not run. Returns 1, 2 or 3 for an invalid RUC, DNI or
     ''' RUT, 3 also when an existing person is loaded, and 4 for a duplicate. An exception shows the
-    ''' support alert and returns 0, so Grabar continues.
+    ''' support alert and returns -1, so Grabar does not save.
     ''' </summary>
     Public Function Buscar_Nro_Doc() As Integer
         Dim iId As Integer
@@ -339,6 +339,8 @@ Salir:
             End If
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            Buscar_NroDoc = True
+            Buscar_Nro_Doc = -1
         End Try
 
     End Function
