@@ -293,10 +293,9 @@ Partial Public Class ClienteEdit
 
         Dim _Dist As DataRow
         _Dist = TB_Dist.NewRow
-        ' SECUENCIA is the current row count plus one, so 3 rows give 4. After a delete the count
-        ' falls, and a new row can reuse a number still held by another row: deleting 2 of 1, 2, 3
-        ' leaves 2 rows, and the next row also gets 3.
-        Dim k As Integer = TB_Dist.Rows.Count
+        ' SECUENCIA is the highest SECUENCIA in the table plus one, so numbers stay unique after
+        ' a delete.
+        Dim k As Integer = TB_Dist.Select().Select(Function(r) CInt(r("SECUENCIA"))).DefaultIfEmpty(0).Max()
         _Dist.Item("SECUENCIA") = k + 1
         _Dist.Item("NUMERO_IDENTIDAD") = BE.Numero_Identidad
         _Dist.Item("AGENCIA") = cboAgencia2.Descripcion
@@ -480,7 +479,8 @@ Partial Public Class ClienteEdit
             Case 3
                 If Cadena.Length = 11 Then
                     Try
-                        Dim numero As Integer = (Int32.Parse(Cadena) / 1)
+                        Dim numero As Long = (Int64.Parse(Cadena) / 1)
+                        bolRet = True
 
                     Catch ex As Exception
                         bolRet = False
