@@ -534,7 +534,7 @@ Partial Class Clientes
         Me.rgFiltro.Properties.Appearance.Options.UseBackColor = True
         Me.rgFiltro.Properties.Appearance.Options.UseFont = True
         Me.rgFiltro.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
-        Me.rgFiltro.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Código"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Descripción"), New DevExpress.XtraEditors.Controls.RadioGroupItem(3, "Nro. Doc."), New DevExpress.XtraEditors.Controls.RadioGroupItem(3, "Todos")})
+        Me.rgFiltro.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Código"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "Descripción"), New DevExpress.XtraEditors.Controls.RadioGroupItem(2, "Nro. Doc."), New DevExpress.XtraEditors.Controls.RadioGroupItem(3, "Todos")})
         Me.rgFiltro.Size = New System.Drawing.Size(509, 28)
         Me.rgFiltro.TabIndex = 233
         '
