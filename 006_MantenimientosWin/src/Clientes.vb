@@ -75,8 +75,14 @@ Public Class Clientes
     End Sub
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
+        If BackgroundWorker1.CancellationPending Then
+            e.Cancel = True
+        End If
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed OrElse Me.Disposing Then
+            Exit Sub
+        End If
         Actualizar_Fin()
     End Sub
     Private Sub btnAuditoria_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAuditoria.ItemClick
@@ -258,13 +264,15 @@ Public Class Clientes
         End If
 
         ' The .xls format allows at most 65,536 rows per sheet, so larger lists go to .xlsx.
+        Dim tempBase As String = My.Computer.FileSystem.GetTempFileName
         If GridView1.RowCount < 65000 Then
-            nameFile = My.Computer.FileSystem.GetTempFileName.ToString & "_Clientes.xls"
+            nameFile = tempBase & "_Clientes.xls"
             GridView1.ExportToXls(nameFile, options)
         Else
-            nameFile = My.Computer.FileSystem.GetTempFileName.ToString & "_Clientes.xlsx"
+            nameFile = tempBase & "_Clientes.xlsx"
             GridView1.ExportToXlsx(nameFile)
         End If
+        My.Computer.FileSystem.DeleteFile(tempBase)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with the program associated with its extension.
         Process.Start(nameFile)
