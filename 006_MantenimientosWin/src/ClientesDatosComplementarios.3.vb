@@ -127,8 +127,8 @@ Partial Public Class ClientesDatosComplementarios
         txtLocalidad.EditValue = BEDistribucion.Localidad
         diasVisita = BEDistribucion.DiasVisita
         cboDepartamento.Codigo = BEDistribucion.Iddepartamento
-        txtLatitud.EditValue = BEDistribucion.Longitud
-        txtLongitud.EditValue = BEDistribucion.Latitud
+        txtLatitud.EditValue = BEDistribucion.Latitud
+        txtLongitud.EditValue = BEDistribucion.Longitud
 
         '***Seteo de los días de visita en los checkbox
         If diasVisita <> "" Then

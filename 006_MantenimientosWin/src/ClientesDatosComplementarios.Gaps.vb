@@ -23,9 +23,9 @@ Partial Public Class ClientesDatosComplementarios
             BEDistribucion.Iddistrito = Val(cboUbigeo2.Codigo)
             BEDistribucion.Departamento = txtDepartamento.EditValue
             BEDistribucion.Localidad = txtLocalidad.EditValue
-            ' inicio shows Longitud in txtLatitud and Latitud in txtLongitud; saved the same way back.
-            BEDistribucion.Longitud = txtLatitud.EditValue
-            BEDistribucion.Latitud = txtLongitud.EditValue
+            ' inicio shows Latitud in txtLatitud and Longitud in txtLongitud; saved the same way back.
+            BEDistribucion.Latitud = txtLatitud.EditValue
+            BEDistribucion.Longitud = txtLongitud.EditValue
             Dim dias As New List(Of String)
             For Each chk In New DevExpress.XtraEditors.CheckEdit() {chkLunes, chkMartes, chkMiercoles, chkJueves, chkViernes, chkSabado, chkDomingo}
                 If chk.Checked Then dias.Add(CStr(chk.Properties.ValueChecked))

@@ -73,10 +73,20 @@ Public Class PantallasGTests
                 Ctl(pantalla, "txtRepresentanteNombres").EditValue = "LUIS"
                 Ctl(pantalla, "chkMartes").Checked = True
                 Ctl(pantalla, "chkViernes").Checked = True
+                Ctl(pantalla, "txtLatitud").EditValue = "-12.0464"
+                Ctl(pantalla, "txtLongitud").EditValue = "-77.0428"
                 Ctl(pantalla, "btnGrabar").PerformClick()
             End Using
             Assert.Equal("LUIS", Clientes_BL.traerRepresentantesPorCliente(4).Nombres)
             Assert.Equal("2,5", Clientes_BL.traerDistribucionesPorCliente(4).DiasVisita)
+            Assert.Equal("-12.0464", Ejecutar("SELECT latitud FROM cliente_distribucion WHERE idpersona = 4"))
+            Assert.Equal("-77.0428", Ejecutar("SELECT longitud FROM cliente_distribucion WHERE idpersona = 4"))
+            Ejecutar("UPDATE cliente_distribucion SET latitud = '-8.1116', longitud = '-79.0288' WHERE idpersona = 4")
+            Using pantalla As New ClientesDatosComplementarios With {.Idpersona = 4}
+                pantalla.Show()
+                Assert.Equal("-8.1116", Ctl(pantalla, "txtLatitud").EditValue)
+                Assert.Equal("-79.0288", Ctl(pantalla, "txtLongitud").EditValue)
+            End Using
         Finally
             For Each t In {"cliente_referencia", "cliente_distribucion", "cliente_credito", "cliente_zonificacion"}
                 Ejecutar("DELETE FROM " & t & " WHERE idpersona = 4")
