@@ -196,7 +196,7 @@ Partial Class ClientesDatosComplementarios
         'chkViernes
         '
         Me.chkViernes.AllowHtmlTextInToolTip = DevExpress.Utils.DefaultBoolean.Default
-        Me.chkViernes.EditValue = ""
+        Me.chkViernes.EditValue = "0"
         Me.chkViernes.Location = New System.Drawing.Point(514, 272)
         Me.chkViernes.MenuManager = Me.BarManager1
         Me.chkViernes.Name = "chkViernes"
@@ -236,7 +236,7 @@ Partial Class ClientesDatosComplementarios
         Me.chkViernes.Properties.NullStyle = DevExpress.XtraEditors.Controls.StyleIndeterminate.Unchecked
         Me.chkViernes.Properties.ValueChecked = "5"
         Me.chkViernes.Properties.ValueGrayed = ""
-        Me.chkViernes.Properties.ValueUnchecked = ""
+        Me.chkViernes.Properties.ValueUnchecked = "0"
         Me.chkViernes.Size = New System.Drawing.Size(75, 22)
         Me.chkViernes.TabIndex = 33
         Me.chkViernes.ToolTipIconType = DevExpress.Utils.ToolTipIconType.WindLogo
