@@ -950,9 +950,9 @@ Partial Class CobranzaDocumento
         Me.txtImporte.Properties.Appearance.Options.UseFont = True
         Me.txtImporte.Properties.Appearance.Options.UseTextOptions = True
         Me.txtImporte.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.txtImporte.Properties.DisplayFormat.FormatString = "0.0"
+        Me.txtImporte.Properties.DisplayFormat.FormatString = "0.00"
         Me.txtImporte.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.txtImporte.Properties.EditFormat.FormatString = "0.0"
+        Me.txtImporte.Properties.EditFormat.FormatString = "0.00"
         Me.txtImporte.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.txtImporte.Properties.Mask.EditMask = "n2"
         Me.txtImporte.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
