@@ -459,9 +459,9 @@ Partial Public Class CobranzaDocumento
 
         Dim Row1 As DataRow
         For Each Row1 In Tabla_FPV.Rows
-            ' A second cheque with the same code is summed into the existing row, and that row
-            ' keeps the bank, number, dates and currency of the first cheque.
-            If Row1("codigo_forma_pagoventa") = Codigo_Forma_PagoVenta And Row1("codigo_moneda") = "01" Then
+            ' A cheque with the same bank and number is summed into its existing cheque row, and
+            ' that row keeps the dates and currency first entered for it.
+            If Row1("flag_cheque").ToString() = "S" AndAlso Row1("banco_cheque").ToString() = Convert.ToString(Me.txtBanco.EditValue) AndAlso Row1("numero_cheque").ToString() = Convert.ToString(Me.txtNumeroCheque.EditValue) AndAlso (Row1("codigo_forma_pagoventa") = Codigo_Forma_PagoVenta And Row1("codigo_moneda") = "01") Then
                 Row1("importe") = Row1("importe") + Imp
                 Row1("importe_total") = Row1("importe_total") + Imp
                 Exit Sub
