@@ -75,8 +75,8 @@ Partial Public Class CobranzaDocumento
             ' There is only one change row. If it already exists, it is reused rather than added
             ' again.
             If drFPV("codigo_forma_pagoventa") = "000" Then
-                drFPV("importe") = Format(SCambio, "n")
-                drFPV("importe_total") = Format(SCambio, "n")
+                drFPV("importe") = -Format(SCambio, "n")
+                drFPV("importe_total") = -Format(SCambio, "n")
                 Exit Sub
             End If
         Next
@@ -334,7 +334,11 @@ Partial Public Class CobranzaDocumento
         End If
 
         ' EliminarFPV deletes by this number, so every row that shares it is removed together.
-        drowFPV("movimiento") = Tabla_FPV.Rows.Count + 1
+        Dim vMovimiento As Integer = Tabla_FPV.Rows.Count
+        For Each drFPV As DataRow In Tabla_FPV.Rows
+            If Not IsDBNull(drFPV("movimiento")) AndAlso CInt(drFPV("movimiento")) > vMovimiento Then vMovimiento = CInt(drFPV("movimiento"))
+        Next
+        drowFPV("movimiento") = vMovimiento + 1
         drowFPV("codigo_forma_pagoventa") = "004"
         drowFPV("codigo_moneda") = busDocRef.Tabla.Rows(0)("codigo_moneda")
         drowFPV("forma_pagoventa") = "PAGO CON NC/" & busDocRef.Tabla.Rows(0)("doc") & " " & busDocRef.Tabla.Rows(0)("moneda_abreviado")
