@@ -25,24 +25,33 @@ Public Class ColasPendientesProcesar
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Try
-            Dim _Where As String = " fecha BETWEEN '" & MiFechaDDMMYYY(deFechaInicio.EditValue) & "' AND '" & MiFechaDDMMYYY(deFechaFin.EditValue) & "'"
+            Dim fechaInicio As Object = Nothing
+            Dim fechaFin As Object = Nothing
+            Dim marca As Object = Nothing
+            Dim tienda As Object = Nothing
+            Me.Invoke(New MethodInvoker(Sub()
+                                            fechaInicio = deFechaInicio.EditValue
+                                            fechaFin = deFechaFin.EditValue
+                                            marca = cbMarca.EditValue
+                                            tienda = cbTienda.EditValue
+                                        End Sub))
+            Dim _Where As String = " fecha BETWEEN '" & MiFechaDDMMYYY(fechaInicio) & "' AND '" & MiFechaDDMMYYY(fechaFin) & "'"
 
             ' Any mode other than 1 or 2 leaves only the date filter.
             Dim tipo As Integer = Convert.ToInt32(e.Argument)
             Select Case tipo
                 Case 1
                     ' Single quotes are doubled so the value stays inside one SQL string literal.
-                    _Where = _Where & " and MARCA='" & Replace(Convert.ToString(cbMarca.EditValue), "'", "''") & "'"
+                    _Where = _Where & " and MARCA='" & Replace(Convert.ToString(marca), "'", "''") & "'"
                 Case 2
-                    _Where = _Where & " and IPTIENDA='" & Replace(Convert.ToString(cbTienda.EditValue), "'", "''") & "'"
+                    _Where = _Where & " and IPTIENDA='" & Replace(Convert.ToString(tienda), "'", "''") & "'"
             End Select
 
             e.Result = TelviZo.BusinessLogic.Help_Desk_BL.Listar_Colas(_Where)
 
         Catch ex As Exception
-            ' Any failure yields Nothing, so the completed handler reports "No se encontraron
-            ' datos" instead of the error.
-            e.Result = Nothing
+            ' Any failure is passed on to the completed handler, which shows the error.
+            Throw
         End Try
     End Sub
 
@@ -65,12 +74,15 @@ Public Class ColasPendientesProcesar
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Try
-            If e.Result IsNot Nothing Then
+            beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            If e.Error IsNot Nothing Then
+
+                MessageBox.Show(e.Error.Message)
+            ElseIf e.Result IsNot Nothing Then
 
                 Dim dt As DataTable = CType(e.Result, DataTable)
                 gvDetalleColas.GridControl.DataSource = dt
                 gvDetalleColas.BestFitColumns()
-                beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             Else
 
                 MessageBox.Show("No se encontraron datos")
