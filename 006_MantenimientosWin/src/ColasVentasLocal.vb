@@ -36,6 +36,7 @@ Public Class ColasVentasLocal
     ''' the next one. The flag makes the later call log and return. It is cleared in Finally.
     ''' </summary>
     Private _procesando As Boolean = False
+    Private ReadOnly _bloqueoProceso As New Object()
 
     Public Sub New(conexionAsincrono As String, prefijoColas As String, maquina As String, obtenerVentaDetallada As Func(Of Integer, Object), convertirVentaJson As Func(Of Object, String))
         _conexion = conexionAsincrono
@@ -73,12 +74,14 @@ Public Class ColasVentasLocal
     ''' </summary>
     Public Sub EjecutarUnaVez()
 
-        If _procesando Then
-            EscribirLog("Proceso omitido: todavía hay una ejecución anterior en curso.")
-            Return
-        End If
+        SyncLock _bloqueoProceso
+            If _procesando Then
+                EscribirLog("Proceso omitido: todavía hay una ejecución anterior en curso.")
+                Return
+            End If
 
-        _procesando = True
+            _procesando = True
+        End SyncLock
 
         Try
             Dim dtVentasCabecera = ListarVentasCabecera()
