@@ -138,9 +138,9 @@ Public Class Comisiones
             TBCobranza = Documento_Transaccion_BL.ListaTodosMovimientosPorFechas(deDesde.EditValue, deHasta.EditValue, cboVendedor.Codigo)
             txtTotalCobranza.EditValue = IIf(IsDBNull(TBCobranza.Compute("sum(importe_soles)", "importe_soles<>0")), 0, TBCobranza.Compute("sum(importe_soles)", "importe_soles<>0"))
             ' Collections are divided by the highest price, which gives a unit count. For example,
-            ' 3,100 / 31 = 100, and 100 × 1.50 = 150. Val returns Double, so a PVP of 0 gives
-            ' Infinity or NaN instead of an error.
-            txtComisionCreditoBruto.EditValue = Val(txtTotalCobranza.EditValue) / Val(txtPVP.EditValue)
+            ' 3,100 / 31 = 100, and 100 × 1.50 = 150. The division is done in Decimal, so a PVP of
+            ' 0 raises an error that lands in the Catch.
+            txtComisionCreditoBruto.EditValue = CDec(Val(txtTotalCobranza.EditValue)) / CDec(Val(txtPVP.EditValue))
             txtComisionCredito.EditValue = Val(txtComisionCreditoBruto.EditValue) * Val(txtComisionMinima.EditValue)
 
             txtTotalComision.EditValue = Val(txtComisionVentaContado.EditValue) + Val(txtComisionCredito.EditValue)
@@ -240,9 +240,11 @@ Public Class Comisiones
     End Sub
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         hilo_inicio()
+        If BackgroundWorker1.CancellationPending Then e.Cancel = True
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed Then Exit Sub
         hilo_fin()
     End Sub
 
