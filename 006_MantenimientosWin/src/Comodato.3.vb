@@ -37,7 +37,7 @@ Partial Public Class Comodato
                 If GridView1.GetFocusedRowCellValue("flag_cerrado") <> "S" Then
                     If GridView1.GetFocusedRowCellValue("codigo_estado") <> "05" Then
 
-                        Dim Pregunta As New Mensaje_Confirmacion
+                        Using Pregunta As New Mensaje_Confirmacion
                         Pregunta.Titulo = "Anular"
                         Pregunta.Mensaje = "¿Desea anular el Comodato N°: " & GridView1.GetFocusedRowCellValue("documento")
                         Pregunta.ShowDialog()
@@ -56,6 +56,7 @@ Partial Public Class Comodato
                                 End If
                             End If
                         End If
+                        End Using
 
                     Else
                         AlertControl1.Show(Me, "Proceso denegado", "El documento esta Anular.", "error", My.Resources.problema)
@@ -78,6 +79,7 @@ Partial Public Class Comodato
             Dim frmAuditoria As New Ver_Auditoria
             frmAuditoria.Id_Registro = GridView1.GetFocusedRowCellValue("idauditoria")
             frmAuditoria.ShowDialog()
+            frmAuditoria.Dispose()
             ' The list reloads after the audit window closes, even if nothing changed.
             Actualizar()
         Else
