@@ -135,17 +135,17 @@ Partial Public Class ComodatoEdit
                             ' With no presentations, the row's cajas and botellas stay empty.
                             If TBPresentaciones.Rows.Count > 0 Then
                                 For Each filaP As DataRow In TBPresentaciones.Rows
-                                    ' Every non-default presentation adds to the box count, but
-                                    ' botellas keeps only the remainder from the last one. For
+                                    ' Boxes and bottles both come from the first non-default
+                                    ' presentation. For
                                     ' example, a quantity of 30 with factor 12 gives 2.5 boxes and
                                     ' 6 bottles.
                                     If filaP("flag_predeterminado") <> "S" Then
                                         cantidad_cajas = cantidad_cajas + (fila("cantidad") / filaP("factor_alm_multiplica_por"))
                                         cantidad_botellas = (fila("cantidad") Mod filaP("factor_alm_multiplica_por"))
+                                        Exit For
                                     End If
                                 Next
-                                ' Fix truncates toward zero only after all presentations are
-                                ' summed, so 2.5 becomes 2 boxes.
+                                ' Fix truncates toward zero, so 2.5 becomes 2 boxes.
                                 fila("cajas") = Fix(cantidad_cajas)
                                 fila("botellas") = cantidad_botellas
                             End If
