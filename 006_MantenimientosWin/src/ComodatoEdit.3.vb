@@ -216,7 +216,7 @@ Partial Public Class ComodatoEdit
             txtNumero_documento.EditValue = Val(TBDocumento.Rows(0).Item("numero_actual")) + 1
             total_items = TBDocumento.Rows(0).Item("numero_items")
 
-        Else
+        ElseIf TBDocumento.Rows.Count > 0 Then
             total_items = TBDocumento.Rows(0).Item("numero_items")
         End If
     End Sub
