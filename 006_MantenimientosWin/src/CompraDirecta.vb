@@ -9,6 +9,7 @@ Imports TelviZo.BusinessLogic
 ''' </summary>
 Public Class CompraDirecta
     Dim TB As New DataTable
+    Dim TB_Carga As DataTable
     ''' <summary>
     ''' Carries a failure message from the worker thread to Actualizar_Fin. Empty means the load
     ''' succeeded.
@@ -69,6 +70,7 @@ Public Class CompraDirecta
     ''' here.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         Actualizar_Fin()
     End Sub
 
@@ -300,20 +302,21 @@ Public Class CompraDirecta
         Msje_Error = ""
 
         Try
-            ' Runs on the worker thread, so no control is touched here. TB is replaced in full,
-            ' and the grid keeps showing the previous table until Actualizar_Fin binds this one.
-            TB = Compra_Solicitud_BL.traerDetallesRecepcionados
+            ' Runs on the worker thread, so no control is touched here. The new table is built
+            ' apart from TB, and TB and the grid keep the previous table until Actualizar_Fin swaps it in.
+            Dim TB_Nueva As DataTable = Compra_Solicitud_BL.traerDetallesRecepcionados
             
             '---------------------------------------------------------------
-            TB.Columns.Add("atender_ahora", GetType(Decimal))
+            TB_Nueva.Columns.Add("atender_ahora", GetType(Decimal))
 
-            For Each row As DataRow In TB.Rows
+            For Each row As DataRow In TB_Nueva.Rows
                 ' Starting at zero keeps the comparisons in gvSolicitudes_CellValueChanged away
                 ' from DBNull and matches the unticked ok.
                 row("atender_ahora") = 0.0
             Next
             '---------------------------------------------------------------
-            TB.AcceptChanges()
+            TB_Nueva.AcceptChanges()
+            TB_Carga = TB_Nueva
         Catch ex As Exception
             Msje_Error = ex.Message
         End Try
@@ -332,6 +335,7 @@ Public Class CompraDirecta
             Exit Sub
         End If
 
+        TB = TB_Carga
         gcSolicitudes.DataSource = TB
        
         gvSolicitudes.BestFitColumns()
@@ -346,6 +350,7 @@ Public Class CompraDirecta
 
             frm.Id_Registro = gvSolicitudes.GetFocusedRowCellValue("idauditoria")
             frm.ShowDialog()
+            frm.Dispose()
 
             Actualizar()
         Else
