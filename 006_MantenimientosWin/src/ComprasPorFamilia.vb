@@ -53,12 +53,12 @@ Partial Public Class ComprasPorFamilia
         For Each dr As DataRow In rows
             ' Only a supplier's first row adds an entry; later rows of the same supplier are
             ' skipped, since the sum below already covers them.
-            Dim drAux2() As DataRow = ttproveedores.Select("proveedor='" & dr.Item("persona") & "'")
+            Dim drAux2() As DataRow = ttproveedores.Select("proveedor='" & EscaparValorSql(dr.Item("persona")) & "'")
             Dim Total As Decimal
             If drAux2.Count = 0 Then
                 ' Compute gives DBNull when no row matches, which becomes 0. IIf evaluates both
                 ' branches, so the sum is computed twice.
-                Total = IIf(IsDBNull(TB.Compute("sum(importe)", "persona='" & dr.Item("persona") & "'")), 0, TB.Compute("sum(importe)", "persona='" & dr.Item("persona") & "'"))
+                Total = IIf(IsDBNull(TB.Compute("sum(importe)", "persona='" & EscaparValorSql(dr.Item("persona")) & "'")), 0, TB.Compute("sum(importe)", "persona='" & EscaparValorSql(dr.Item("persona")) & "'"))
                 drAux = ttproveedores.NewRow
                 drAux.Item("proveedor") = dr.Item("persona")
                 drAux.Item("importe") = Total
@@ -139,7 +139,7 @@ Partial Public Class ComprasPorFamilia
 
         ' Keeps each category once, in order of first appearance.
         For Each dr As DataRow In TB.Rows
-            rows2 = ttcategorias.Select("categoria='" & dr.Item("categoria") & "'")
+            rows2 = ttcategorias.Select("categoria='" & EscaparValorSql(dr.Item("categoria")) & "'")
             If rows2.Count = 0 Then
                 nuevoReg = ttcategorias.NewRow
                 nuevoReg.Item("categoria") = dr.Item("categoria")
@@ -152,7 +152,7 @@ Partial Public Class ComprasPorFamilia
 
         For Each col As DataRow In ttcategorias.Rows
 
-            Dim rows() As DataRow = TB.Select("categoria='" & col.Item("categoria") & "'")
+            Dim rows() As DataRow = TB.Select("categoria='" & EscaparValorSql(col.Item("categoria")) & "'")
 
             ' Exit For below makes this run once per category; the rows only check that the
             ' category has data.
@@ -171,7 +171,7 @@ Partial Public Class ComprasPorFamilia
 
                 ' Sum over all rows of the category, kept as Decimal, so it is not rounded as the
                 ' supplier totals are.
-                Total = IIf(IsDBNull(TB.Compute("sum(importe)", "categoria='" & col.Item("categoria") & "'")), 0, TB.Compute("sum(importe)", "categoria='" & col.Item("categoria") & "'"))
+                Total = IIf(IsDBNull(TB.Compute("sum(importe)", "categoria='" & EscaparValorSql(col.Item("categoria")) & "'")), 0, TB.Compute("sum(importe)", "categoria='" & EscaparValorSql(col.Item("categoria")) & "'"))
 
                 ' The series were cleared at the start, so idxSerie always points to the series
                 ' just added.
@@ -208,6 +208,7 @@ Partial Public Class ComprasPorFamilia
     End Sub
 
     Dim msg_error As String
+    Dim idCategoriaSel, idLineaSel, idSublineaSel, fechaInicioSel, fechaFinSel As Object
 
 
     Public Sub traerOrdenes()
@@ -217,6 +218,12 @@ Partial Public Class ComprasPorFamilia
 
         ' Controls stay disabled until RunWorkerCompleted calls traerOrdenesFin.
         bloqueaBotones(False)
+
+        idCategoriaSel = gvPrincipal.GetFocusedRowCellValue("idcategoria")
+        idLineaSel = gvPrincipal.GetFocusedRowCellValue("idlinea")
+        idSublineaSel = gvPrincipal.GetFocusedRowCellValue("idsublinea")
+        fechaInicioSel = deFechaInicio.EditValue
+        fechaFinSel = deFechaFin.EditValue
 
         BackgroundWorker1.RunWorkerAsync()
 
@@ -233,9 +240,9 @@ Partial Public Class ComprasPorFamilia
             ' the focused category, line and subline.
             Dim strFiltro As String = " a.idorden in (select distinct cab.idorden  from compras_orden_cabecera cab left join compras_orden_Detalle a on cab.idorden = a.idorden " &
                                   "left join productos b on a.codigo_producto=b.CODIGO_PRODUCTO " &
-                                  "where cab.flag_aprobado='S' and a.codigo_estado<>'05' and  b.idcategoria='" & EscaparValorSql(gvPrincipal.GetFocusedRowCellValue("idcategoria")) & "' and b.idlinea='" & EscaparValorSql(gvPrincipal.GetFocusedRowCellValue("idlinea")) & "' and b.idsublinea='" & EscaparValorSql(gvPrincipal.GetFocusedRowCellValue("idsublinea")) & "')"
+                                  "where cab.flag_aprobado='S' and a.codigo_estado<>'05' and  b.idcategoria='" & EscaparValorSql(idCategoriaSel) & "' and b.idlinea='" & EscaparValorSql(idLineaSel) & "' and b.idsublinea='" & EscaparValorSql(idSublineaSel) & "')"
 
-            TBOrdenes = Compra_Orden_BL.Listar_Todos_Cabecera(deFechaInicio.EditValue, deFechaFin.EditValue, strFiltro)
+            TBOrdenes = Compra_Orden_BL.Listar_Todos_Cabecera(fechaInicioSel, fechaFinSel, strFiltro)
 
         Catch ex As Exception
             ' The error is only stored here; traerOrdenesFin shows it on the UI thread, and
@@ -307,7 +314,7 @@ Partial Public Class ComprasPorFamilia
 
             ' If a window with this Tag is already open, it is focused instead of opening another.
             For Each f As Form In Me.MdiParent.MdiChildren
-                If f.Tag = "ORDEN-COMPRA-" & gvOrdenes.GetFocusedRowCellValue("idorden") Then
+                If f.Tag = "OC_" & gvOrdenes.GetFocusedRowCellValue("idorden") Then
                     f.Focus()
                     Return
                 End If
