@@ -49,6 +49,7 @@ Public Class Con_Movimiento_Cuenta_Banco
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed Then Exit Sub
         Actualizar_Fin()
     End Sub
 
@@ -173,6 +174,8 @@ Public Class Con_Movimiento_Cuenta_Banco
         ' being started.
         If (BackgroundWorker1.IsBusy) Then
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", "error", My.Resources.problema)
+        ElseIf String.IsNullOrEmpty(Convert.ToString(cbBancoCuenta.EditValue)) OrElse TB_Banco_Cuenta.Select("indice='" & cbBancoCuenta.EditValue & "'").Length = 0 Then
+            AlertControl1.Show(Me, "Error", "No ha seleccionado ninguna cuenta", "error", My.Resources.problema)
         Else
             BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             btnActualizar.Enabled = False
@@ -180,8 +183,8 @@ Public Class Con_Movimiento_Cuenta_Banco
             btnAuditoria.Enabled = False
             cbBancoCuenta.Enabled = False
 
-            ' If no row matches, Codigo_Banco, Cuenta_Banco and Filtro keep their values from the
-            ' previous query. If several rows match, the last one wins.
+            ' At least one row matches here, as checked above. If several rows match, the last
+            ' one wins.
             Dim NewsFilas() As DataRow = TB_Banco_Cuenta.Select("indice='" & cbBancoCuenta.EditValue & "'")
             For Each row As DataRow In NewsFilas
                 Codigo_Banco = row("codigo_banco")
@@ -228,8 +231,10 @@ Public Class Con_Movimiento_Cuenta_Banco
             ' On error the grid keeps the previous data and the totals are not updated.
             Exit Sub
         End If
+        Importe_Saldo = 0
         GridControl2.DataSource = TB
         GridView1.BestFitColumns()
+        GridView1.UpdateTotalSummary()
 
         txtSaldo.EditValue = Importe_Saldo
         ' Saldo Banco is the balance plus uncashed cheques, e.g. 1,000.00 + 250.00 = 1,250.00.

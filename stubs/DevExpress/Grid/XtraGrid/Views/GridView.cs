@@ -269,6 +269,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
 
         public void BestFitColumns() => GridControl?.Display.BestFit(null);
+        /// <summary>Computes the columns' total summaries now (a custom one raises CustomSummaryCalculate).</summary>
+        public void UpdateTotalSummary() { foreach (var c in Columns) foreach (var i in c.Summary) i.Calculate(this); }
         public void ClearGrouping()
         {
             BeginSort();
