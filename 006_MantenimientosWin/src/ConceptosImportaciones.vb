@@ -22,9 +22,9 @@ Public Class ConceptosImportaciones
 
     End Sub
     Public Sub editar()
-        ' Gating on the button's visibility makes a double-click on the grid follow the same rule
+        ' Gating on the button's visibility and enabled state makes a double-click on the grid follow the same rule
         ' as the toolbar.
-        If Me.btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then
+        If Me.btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always AndAlso Me.btnEditar.Enabled Then
             ' In VB, <> Nothing compares against the type's default value, so an empty focused row
             ' and an id of 0 are both skipped.
             If Me.gvPrincipal.GetFocusedRowCellValue("idimportacion_concepto") <> Nothing Then
@@ -40,7 +40,7 @@ Public Class ConceptosImportaciones
     Public Sub anular()
         ' "02" is chkEstado's unchecked value, so rows already inactive are not offered for
         ' voiding.
-        If Me.gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "02" Then
+        If Me.gvPrincipal.GetFocusedRowCellValue("codigo_estado") IsNot Nothing AndAlso Me.gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "02" Then
             Dim msg As New Mensaje_Confirmacion
             msg.Titulo = "Pregunta"
             msg.Mensaje = "¿Esta seguro de anular el documento " & Me.gvPrincipal.GetFocusedRowCellValue("concepto") & "?"
