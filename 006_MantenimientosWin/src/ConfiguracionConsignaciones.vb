@@ -95,6 +95,7 @@ Public Class ConfiguracionConsignaciones
             Dim x As New ConfiguracionConsignacionesEdit
             x.strTipo = ""
             x.ShowDialog()
+            x.Dispose()
             ' Reloads after every close of the editor, including a cancelled one.
             Me.Actualizar()
         Catch ex As Exception
@@ -112,6 +113,7 @@ Public Class ConfiguracionConsignaciones
             ' Nuevo passes an empty strTipo instead.
             x.IDSECUENCIA = CStr(GridView2.GetFocusedRowCellValue("IDSECUENCIA"))
             x.ShowDialog()
+            x.Dispose()
             ' The list is reloaded after the editor closes, whatever the dialog result, so saved
             ' changes show up.
             Me.Actualizar()
