@@ -30,6 +30,10 @@ Public Class ConfiguracionConsignacionesEdit
     Private Sub btnGrabar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGrabar.ItemClick
         ' Other strTipo values insert a new entry. Both paths read the client from the first row
         ' of cboCliente.Tabla, so a client must be chosen first.
+        If cboCliente.Tabla Is Nothing OrElse cboCliente.Tabla.Rows.Count = 0 Then
+            MsgBox("Seleccione un cliente", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         If strTipo = "E" Then
             ConfiguracionConsignaciones_BL.Actualizar(IDSECUENCIA, CStr(cboCliente.Tabla.Rows.Item(0).Item("idpersona")), CStr(cboCliente.Tabla.Rows.Item(0).Item("numero_identidad")), CStr(cboAlmacen.EditValue))
             AlertControl1.Show(Me, "Actualizacion de Consignacion ", "Consignacion se actualizo correctamente", My.Resources.Resources.ok)
