@@ -102,6 +102,12 @@ Partial Public Class ConsignacionEdit
 
             End If
 
+            ' SysJalneLin lines carry boxes and bottles, which the detail query does not return.
+            If CredencialSistema = eCredencial.SysJalneLin Then
+                TB.Columns.Add("cajas", GetType(Integer))
+                TB.Columns.Add("botellas", GetType(Integer))
+            End If
+
 
             gcPrincipal.DataSource = TB
             gvPrincipal.BestFitColumns()
@@ -217,8 +223,8 @@ Partial Public Class ConsignacionEdit
             frm.BE.Glosa = IIf(IsDBNull(gvPrincipal.GetFocusedRowCellValue("glosa")), "", gvPrincipal.GetFocusedRowCellValue("glosa"))
 
             If CredencialSistema = eCredencial.SysJalneLin Then
-                frm.BE.Cajas = gvPrincipal.GetFocusedRowCellValue("cajas")
-                frm.BE.Botellas = gvPrincipal.GetFocusedRowCellValue("botellas")
+                frm.BE.Cajas = IIf(IsDBNull(gvPrincipal.GetFocusedRowCellValue("cajas")), 0, gvPrincipal.GetFocusedRowCellValue("cajas"))
+                frm.BE.Botellas = IIf(IsDBNull(gvPrincipal.GetFocusedRowCellValue("botellas")), 0, gvPrincipal.GetFocusedRowCellValue("botellas"))
             End If
 
             frm.ShowDialog()
@@ -275,7 +281,14 @@ Partial Public Class ConsignacionEdit
                 If Filas.Length > 0 Then
                     Filas = TB.Select("codigo_producto='" & frm.BE.Codigo_Producto & "'")
                     For Each Fila In Filas
+                        Dim Cant As Decimal = Fila("cantidad")
                         Fila("cantidad") += 1
+                        If Cant <> 0 Then
+                            Fila("descuento") = Fila("descuento") * (Cant + 1) / Cant
+                            Fila("importe_impuesto") = Fila("importe_impuesto") * (Cant + 1) / Cant
+                            Fila("importe_subtotal") = Fila("importe_subtotal") * (Cant + 1) / Cant
+                            Fila("importe_total") = Fila("importe_total") * (Cant + 1) / Cant
+                        End If
                     Next
                     ' AcceptChanges marks every row as unchanged. After it, added and modified
                     ' rows can no longer be told apart by RowState.
@@ -301,6 +314,7 @@ Partial Public Class ConsignacionEdit
                     Fila("importe_total") = frm.BE.Importe_Total
                     Fila("codigo_unimed") = frm.BE.Codigo_UniMed
                     Fila("flag_inafecto") = frm.BE.Flag_Inafecto
+                    Fila("glosa") = frm.BE.Glosa
 
 
                     If CredencialSistema = eCredencial.SysJalneLin Then
