@@ -68,17 +68,21 @@ Partial Public Class ConsignacionEdit
                 Dim rpt As New RptDocumentoVenta
                 ' The stored layout is text and is written to a file, because LoadLayout reads it
                 ' from a path.
-                Dim plantillaReporte As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+                Dim archivoTemporal As String = My.Computer.FileSystem.GetTempFileName
+                Dim plantillaReporte As String = archivoTemporal & "_repx"
                 Dim dt As DataTable = New DataTable
 
                 dt = Plantilla_BL.Lista_CB(5028, "S")
                 ' Printing stops with a warning when no template is stored for this document.
                 If IsNothing(dt) Or dt.Rows.Count = 0 Then
+                    System.IO.File.Delete(archivoTemporal)
                     AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
                     Exit Sub
                 Else
                     System.IO.File.WriteAllText(plantillaReporte, dt.Rows(0).Item("archivo"))
                     rpt.LoadLayout(plantillaReporte)
+                    System.IO.File.Delete(plantillaReporte)
+                    System.IO.File.Delete(archivoTemporal)
                     rpt.SqlConnection1.ConnectionString = Conexion()
                     rpt.DataSource = TB
                     rpt.ShowPreview()
@@ -309,7 +313,7 @@ Partial Public Class ConsignacionEdit
                 Neg_DetalleKardex.Porc_descuento = rw.Item("porc_descuento")
                 Neg_DetalleKardex.Importe_subtotal = rw.Item("importe_subtotal")
                 Neg_DetalleKardex.Importe_impuesto = rw.Item("importe_impuesto")
-                Neg_DetalleKardex.Importe_subtotal = rw.Item("importe_total")
+                Neg_DetalleKardex.Importe_total = rw.Item("importe_total")
 
                 Neg_DetalleKardex.Flag_inafecto = rw.Item("flag_inafecto")
                 Neg_DetalleKardex.Costo_Movimiento = 0
