@@ -49,7 +49,8 @@ Partial Public Class ConsignacionEdit
                     If Contar = 0 Then
                         ' The kept row carries the sum of every imported row with that code, e.g.
                         ' rows of 2 and 3 for the same code become one row of 5.
-                        cant_total = CDec(TBImport.Compute("sum(cantidad)", "codigo_producto='" & IIf(IsDBNull(TBCRow.Item("codigo_producto")), "", TBCRow.Item("codigo_producto")) & "'"))
+                        Dim suma As Object = TBImport.Compute("sum(cantidad)", "codigo_producto='" & IIf(IsDBNull(TBCRow.Item("codigo_producto")), "", TBCRow.Item("codigo_producto")) & "'")
+                        cant_total = If(IsDBNull(suma), CDec(TBCRow("cantidad")), CDec(suma))
                         TBCRow("cantidad") = cant_total
                         TBNew.ImportRow(TBCRow)
                     End If
