@@ -30,7 +30,7 @@ Public Class ConsignacionParametros
     End Sub
     Public Sub anular()
         ' Rows whose codigo_estado is already "05" are skipped without a message.
-        If gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
+        If gvPrincipal.GetFocusedRowCellValue("idconsignacion_parametro") <> Nothing AndAlso gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
             Dim f As New Mensaje_Confirmacion
             f.Titulo = "Pregunta"
             f.Mensaje = "¿Esta seguro de anular el documento " & gvPrincipal.GetFocusedRowCellValue("idconsignacion_parametro") & "?"
