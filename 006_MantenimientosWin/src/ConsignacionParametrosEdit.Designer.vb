@@ -123,6 +123,7 @@ Partial Class ConsignacionParametrosEdit
         Me.btnGuardar.Caption = "Guardar"
         Me.btnGuardar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
         Me.btnGuardar.Id = 2
+        Me.btnGuardar.ItemShortcut = New DevExpress.XtraBars.BarShortcut((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.G))
         Me.btnGuardar.LargeGlyph = My.Resources.Resources.accept1
         Me.btnGuardar.Name = "btnGuardar"
         '
@@ -132,7 +133,6 @@ Partial Class ConsignacionParametrosEdit
         Me.btnSalir.Caption = "Salir"
         Me.btnSalir.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
         Me.btnSalir.Id = 3
-        Me.btnSalir.ItemShortcut = New DevExpress.XtraBars.BarShortcut((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.G))
         Me.btnSalir.LargeGlyph = My.Resources.Resources._next
         Me.btnSalir.Name = "btnSalir"
         '
