@@ -139,6 +139,7 @@ Public Class ConsignacionParametrosEdit
             For Each drMarca As DataRow In TBMarca.AsEnumerable().Where(Function(row) row("idconsignacion_parametro") = Id)
                 If IsDBNull(drMarca("codigo_marca")) Then
                     AlertControl1.Show(Me, "Denegado", "Debe ingresar una Marca ", "", My.Resources.problema)
+                    Return True
                 End If
                 ' AndAlso binds tighter than Or, so this reads as (not null and "N") or null. A
                 ' brand with no flag is checked as a single-percentage brand.
@@ -311,7 +312,7 @@ Public Class ConsignacionParametrosEdit
     End Sub
 
     Private Sub gvPrincipal_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles gvPrincipal.RowUpdated
-        If Not gvCategorias.GetRow(e.RowHandle) Is Nothing Then
+        If Not gvPrincipal.GetRow(e.RowHandle) Is Nothing Then
             If Not IsDBNull(gvPrincipal.GetRow(e.RowHandle)("porc_asegurado")) Then
                 ' Switching a brand to per-category zeroes its own percentage, since only category
                 ' values count then.
@@ -465,6 +466,9 @@ Public Class ConsignacionParametrosEdit
     ''' selected brand.
     ''' </summary>
     Private Sub chkCategoria_CheckedChanged(sender As Object, e As EventArgs) Handles chkCategoria.CheckedChanged
+        If Not TypeOf sender Is DevExpress.XtraEditors.CheckEdit Then
+            Exit Sub
+        End If
         If sender.checked = True Then
             gvPrincipal.GetRow(gvPrincipal.GetSelectedRows()(0))("porc_asegurado") = 0
 
@@ -517,7 +521,9 @@ Public Class ConsignacionParametrosEdit
     ''' </summary>
     Private Sub EliminarTodasLasMarcas()
         For Each drMarca As DataRow In TBMarca.Rows
-            EliminarCategoriaPormarca(drMarca("codigo_marca"))
+            If Not IsDBNull(drMarca("codigo_marca")) Then
+                EliminarCategoriaPormarca(drMarca("codigo_marca"))
+            End If
             drMarca.Delete()
         Next
         TBCategorias.AcceptChanges()
