@@ -144,6 +144,7 @@ Partial Public Class ContabilizarVentas
 
         btnBuscar.Enabled = True
         btnActualizar.Enabled = True
+        btnSalir.Enabled = True
         lblProgreso.Visible = False
         Me.btnContabilizar.Enabled = True
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
@@ -163,7 +164,7 @@ Partial Public Class ContabilizarVentas
     ''' next click will do.
     ''' </summary>
     Private Sub BarLargeButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnMarcaDesmarca.ItemClick
-        For i As Integer = 0 To gvPrincipal.RowCount
+        For i As Integer = 0 To gvPrincipal.RowCount - 1
             If marca Then
                 gvPrincipal.SetRowCellValue(i, "ok", marca)
             Else
@@ -206,10 +207,10 @@ Partial Public Class ContabilizarVentas
         If e.Column.FieldName = "ok" Then
             ' Only rows whose flag is "N" keep the new value; for any other flag, every row with
             ' the same doc is unchecked, so those documents cannot be selected.
-            If Me.gvPrincipal.GetFocusedRowCellValue("flag_periodo_cerrado") = "N" Then
+            If Me.gvPrincipal.GetRowCellValue(e.RowHandle, "flag_periodo_cerrado") = "N" Then
                 Exit Sub
             End If
-            Dim splModificar() As DataRow = TB.Select("doc='" & Me.gvPrincipal.GetFocusedRowCellValue("doc") & "'")
+            Dim splModificar() As DataRow = TB.Select("doc='" & Me.gvPrincipal.GetRowCellValue(e.RowHandle, "doc") & "'")
             Dim sp As DataRow
             For i As Integer = 0 To splModificar.Length - 1
                 sp = splModificar(i)
