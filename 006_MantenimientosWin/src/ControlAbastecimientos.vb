@@ -118,7 +118,7 @@ Public Class ControlAbastecimientos
         Else
             ' Every other case writes into the temp folder and opens the file with its associated
             ' program.
-            registros = My.Computer.FileSystem.GetTempFileName.ToString & "_ControlAbastecimientos.xls"
+            registros = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & "_ControlAbastecimientos.xlsx"
             pgcControlAbastecimientos.ExportToXlsx(registros, xlsxOptions)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(registros)
@@ -185,11 +185,12 @@ Public Class ControlAbastecimientos
             formPlant.BEPlantillaXML = plantilla
             If formPlant.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' al fin grabamos
-                Dim pathXML As String = My.Computer.FileSystem.GetTempFileName & ".xml"
+                Dim pathXML As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & ".xml"
                 ' The layout is written to a temp file and read back as text, since Archivo stores
                 ' the XML itself.
                 pgcControlAbastecimientos.SaveLayoutToXml(pathXML)
                 plantilla.Archivo = File.ReadAllText(pathXML)
+                File.Delete(pathXML)
                 If BLPlantillas.Agregar(plantilla) Then
                     AlertControl1.Show(Me, "Grabado", "Se Grabo la Vista Actual", My.Resources.ok)
                     CargaPlantillas() ' refrescamos
