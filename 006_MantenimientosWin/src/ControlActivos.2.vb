@@ -11,6 +11,7 @@ Partial Public Class ControlActivos
         ' keeps the form open while the query runs.
         If BackgroundWorker1.IsBusy Then
             If MessageBox.Show("¿Desea Cancelar la Consulta?", "Salir", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
+                BackgroundWorker1.WorkerSupportsCancellation = True
                 BackgroundWorker1.CancelAsync()
                 Return
             Else
@@ -61,9 +62,11 @@ Partial Public Class ControlActivos
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
+        If BackgroundWorker1.CancellationPending Then e.Cancel = True
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed Then Return
         Actualizar_Fin()
     End Sub
 
