@@ -11,7 +11,7 @@ Partial Public Class ControlActivos
             ' An id of 0 or less counts as no row selected.
             If GridView1.GetFocusedRowCellValue("idcomodato") > 0 Then
                 For Each formulario In MdiParent.MdiChildren
-                    If formulario.Tag = ("Comodato-" & GridView1.GetFocusedRowCellValue("idcomodato")) Then
+                    If formulario.Tag = ("Comodato-" & GridView1.GetFocusedRowCellValue("documento")) Then
                         formulario.Focus()
                         Exit Sub
                     End If
