@@ -144,14 +144,13 @@ Partial Public Class ControlActivosEdit
                             ' for this row.
                             If TBPresentaciones.Rows.Count > 0 Then
                                 For Each rowU As DataRow In TBPresentaciones.Rows
-                                    ' The default presentation is skipped. Every other
-                                    ' presentation adds its boxes to Icajas, but IBotellas keeps
-                                    ' only the last one's remainder.
+                                    ' The default presentation is skipped. Icajas and IBotellas
+                                    ' both keep the values of the last other presentation.
                                     If Not rowU("flag_predeterminado") = "S" Then
                                         ' Example: cantidad 25 with factor 12 gives 25 / 12 =
                                         ' 2.083, truncated below to 2 boxes, and 25 Mod 12 = 1
                                         ' loose bottle.
-                                        Icajas = Icajas + (row("cantidad") / rowU("factor_alm_multiplica_por"))
+                                        Icajas = (row("cantidad") / rowU("factor_alm_multiplica_por"))
                                         IBotellas = row("cantidad") Mod rowU("factor_alm_multiplica_por")
                                     End If
                                 Next
