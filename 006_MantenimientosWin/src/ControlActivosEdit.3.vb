@@ -40,13 +40,13 @@ Partial Public Class ControlActivosEdit
             formProductos.ShowDialog()
             ' Lines are only added when the picker sets Tag to 1.
             If formProductos.Tag = 1 Then
-                ' A product already in the grid gets 1 added to its quantity, whatever quantity
-                ' was picked; only new lines take the picked quantity.
+                ' A product already in the grid gets the picked quantity added to its quantity;
+                ' new lines take the picked quantity.
                 For Each Fila As DataRow In formProductos.Filas
                     Dim encontro As DataRow() = TB.Select("codigo_producto='" & Fila.Item("codigo_producto") & "'")
                     If encontro.Length > 0 Then
                         For Each Filta_Enocntradas As DataRow In encontro
-                            Filta_Enocntradas.Item("cantidad") = Filta_Enocntradas.Item("cantidad") + 1
+                            Filta_Enocntradas.Item("cantidad") = Filta_Enocntradas.Item("cantidad") + Fila.Item("cantidad")
                         Next
                     Else
                         Dim Newfila As DataRow = TB.NewRow
