@@ -10,6 +10,7 @@ Public Class CorteInventario
     Dim IdAlmacen As Integer
     Dim IdEmpresa As Integer
     Dim isInicio As Boolean = False
+    Dim FechaCorte As Object
 
     Private Sub Con_Analisis_Logistico_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.BackgroundWorker1.IsBusy Then
@@ -40,6 +41,7 @@ Public Class CorteInventario
         Me.Actualizar_Inicio()
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed Then Exit Sub
         Me.Actualizar_Fin()
     End Sub
     Private Sub btnBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscar.Click
@@ -101,6 +103,7 @@ Public Class CorteInventario
         Else
             IdEmpresa = cboEmpresas.EditValue
         End If
+        FechaCorte = deFecha.EditValue
 
         ' Clears the previous rows so they are not shown while the new query runs.
         gcDocumentos.DataSource = Nothing
@@ -112,9 +115,8 @@ Public Class CorteInventario
         ' An empty message means success. Actualizar_Fin uses it to decide whether to bind TB.
         Msje_Error = ""
         Try
-            ' IdEmpresa and IdAlmacen were copied in Actualizar before the worker started. The
-            ' date is read here, when the worker runs.
-            TB = AuditoriaBL.Listar_Corte_Inventario(IdEmpresa, IdAlmacen, deFecha.EditValue)
+            ' IdEmpresa, IdAlmacen and FechaCorte were copied in Actualizar before the worker started.
+            TB = AuditoriaBL.Listar_Corte_Inventario(IdEmpresa, IdAlmacen, FechaCorte)
         Catch ex As Exception
             Msje_Error = ex.Message
         End Try
@@ -151,6 +153,10 @@ Public Class CorteInventario
     End Sub
 
     Private Sub deFecha_EditValueChanging(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ChangingEventArgs) Handles deFecha.EditValueChanging
+
+    End Sub
+
+    Private Sub deFecha_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deFecha.EditValueChanged
         If Not isInicio Then
             Actualizar()
         End If
