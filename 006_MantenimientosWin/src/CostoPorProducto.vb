@@ -57,6 +57,7 @@ Public Class CostoPorProducto
 
     Public Sub exportar()
         Dim stempFolder As String = My.Computer.FileSystem.GetTempFileName
+        My.Computer.FileSystem.DeleteFile(stempFolder)
         ' Appending a suffix gives a new path ending in ".xls", e.g. "tmp5.tmp" becomes
         ' "tmp5.tmp_datos.xls".
         stempFolder = stempFolder.ToString + "_datos.xls"
