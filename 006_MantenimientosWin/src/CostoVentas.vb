@@ -226,7 +226,7 @@ Public Class CostoVentas
     Sub recalcular()
         ' A second recalculation is ignored while one is running. Starting the busy worker again
         ' would throw.
-        If BackgroundWorker1.IsBusy = True Then
+        If BackgroundWorker1.IsBusy = True OrElse hiloDatos.IsBusy = True Then
             Exit Sub
         End If
 
