@@ -36,7 +36,7 @@ Public Class CriteriosExterior
 
     Public Sub anular()
         ' "02" is the unchecked value of chkEstado, so rows already shown as inactive are skipped.
-        If gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "02" Then
+        If gvPrincipal.GetFocusedRowCellValue("idcriterio") <> Nothing AndAlso gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "02" Then
             Dim form As New Mensaje_Confirmacion
             form.Titulo = "Pregunta"
             form.Mensaje = "¿Esta seguro de anular el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
