@@ -53,13 +53,13 @@ Public Class CriteriosExteriorAdd
     End Sub
 
     Public Sub eliminar()
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("idcriterio") <> Nothing Then
             Dim msg As New Mensaje_Confirmacion
             msg.Titulo = "Pregunta"
             msg.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
             msg.ShowDialog()
             If msg.Respuesta Then
-                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idpartida")) = True Then
+                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idcriterio")) = True Then
                     AlertControl1.Show(Me, "Éxito", "Se elimino el registro.", "", My.Resources.Resources.accept)
                     actualizar()
                 Else
