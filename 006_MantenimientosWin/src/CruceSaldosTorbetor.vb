@@ -9,9 +9,10 @@ Public Class CruceSaldosTorbetor
     Dim TBDet As New DataTable
     Dim TBStockFecha As New DataTable
     ''' <summary>
-    ''' Both workers share this field, and an empty value means success.
+    ''' The run list worker uses this field, and an empty value means success.
     ''' </summary>
     Dim msg_error As String
+    Dim msg_error_det As String
     Dim BL As New TelviZo.BusinessLogic.ConsultasStock_BL
 
     Sub inicio()
@@ -76,7 +77,7 @@ Public Class CruceSaldosTorbetor
 
     Sub eliminar()
 
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("idpartida") <> Nothing Then
 
             Dim m As New Mensaje_Confirmacion
             m.Titulo = "Pregunta"
@@ -251,7 +252,7 @@ Public Class CruceSaldosTorbetor
             ' sacamos el codigo del almacen matriz ( Centro de distribucion )
             Dim almmatriz = Varios_BL.sysParametroNet("ALMACEN CENTRO DE DISTRIBUCION")
             ' sacamos el stock al dia de la matriz a una fecha determinada para afinar el cruce
-            TBStockFecha = ConsultasStock_BL.stockAlafechaSP(0, almmatriz, deFechaInicio.EditValue, "*")
+            TBStockFecha = ConsultasStock_BL.stockAlafechaSP(0, almmatriz, deFechaStock.EditValue, "*")
 
             ' sumamos el stock alafecha al sistema con el registro de torbetor
             For Each row1 As DataRow In TBDet.Rows
@@ -267,9 +268,9 @@ Public Class CruceSaldosTorbetor
             Next
 
         Catch ex As Exception
-            ' This works the same way as actualizar_inicio: a non-empty msg_error tells
+            ' This works the same way as actualizar_inicio: a non-empty msg_error_det tells
             ' detalle_fin that the load failed.
-            msg_error = ex.Message
+            msg_error_det = ex.Message
         End Try
 
     End Sub
@@ -279,9 +280,9 @@ Public Class CruceSaldosTorbetor
         gcPrincipal.Enabled = True
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         ' probar si ha fallado la conexion
-        If msg_error <> "" Then
-            AlertControl1.Show(Me, "Sin Conexion", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msg_error, My.Resources.problema)
-            msg_error = ""
+        If msg_error_det <> "" Then
+            AlertControl1.Show(Me, "Sin Conexion", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msg_error_det, My.Resources.problema)
+            msg_error_det = ""
         Else
             gcDetalle.DataSource = TBDet
             gvDetalle.BestFitColumns() 'ajusta las columnas al ancho de la grilla
