@@ -19,10 +19,11 @@ Partial Class CuentaCorrienteClientes
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CuentaCorrienteClientes))
         Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
         Me.chkPendientes = New DevExpress.XtraEditors.CheckEdit()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar3 = New DevExpress.XtraBars.Bar()
         Me.btnActualizar = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
@@ -56,7 +57,7 @@ Partial Class CuentaCorrienteClientes
         Me.GridColumn9 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn10 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
-        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
         Me.btnVerDocumento = New DevExpress.XtraBars.BarLargeButtonItem()
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupControl1.SuspendLayout()
