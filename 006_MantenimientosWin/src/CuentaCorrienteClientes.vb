@@ -84,7 +84,9 @@ Public Class CuentaCorrienteClientes
     Public Sub exportar()
         ' The suffix gives the export its own .xls path, so Process.Start opens it with the
         ' program associated with that extension.
-        Dim file = My.Computer.FileSystem.GetTempFileName().ToString + "_cuenta_corriente.xls"
+        Dim tmp = My.Computer.FileSystem.GetTempFileName().ToString
+        Dim file = tmp + "_cuenta_corriente.xls"
+        My.Computer.FileSystem.DeleteFile(tmp)
         gcCuentaCorriente.ExportToXls(file)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(file)
@@ -172,7 +174,7 @@ Public Class CuentaCorrienteClientes
                     ' restarts on each new idtransaccion. For a total of 100 with payments of 30
                     ' and then 20, the printed saldo is 70 and then 50.
                     If ncd = gvCuentaCorriente.GetRowCellValue(i, "idtransaccion") Then
-                        acumulado += gvCuentaCorriente.GetRowCellValue(i, "importe_acuenta")
+                        acumulado += IIf(IsDBNull(gvCuentaCorriente.GetRowCellValue(i, "importe_acuenta")), 0, gvCuentaCorriente.GetRowCellValue(i, "importe_acuenta"))
                     Else
                         acumulado = 0
                         acumulado += IIf(IsDBNull(gvCuentaCorriente.GetRowCellValue(i, "importe_acuenta")), 0, gvCuentaCorriente.GetRowCellValue(i, "importe_acuenta"))
