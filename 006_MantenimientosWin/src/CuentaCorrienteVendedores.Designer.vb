@@ -19,6 +19,7 @@ Partial Class CuentaCorrienteVendedores
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CuentaCorrienteVendedores))
         Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
         Me.LabelControl6 = New DevExpress.XtraEditors.LabelControl()
@@ -28,7 +29,7 @@ Partial Class CuentaCorrienteVendedores
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
         Me.cboVendedores = New Mantenimientos.Win.UC_Buscador_Nuevo()
         Me.btnBuscar = New DevExpress.XtraEditors.SimpleButton()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar3 = New DevExpress.XtraBars.Bar()
         Me.btnActualizar = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
@@ -49,7 +50,7 @@ Partial Class CuentaCorrienteVendedores
         Me.GridColumn6 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn10 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
-        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupControl1.SuspendLayout()
         CType(Me.deFechaFin.Properties.VistaTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
