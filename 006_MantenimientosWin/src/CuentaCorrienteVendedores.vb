@@ -12,6 +12,7 @@ Public Class CuentaCorrienteVendedores
     Dim msg_error As String
 
     Sub actualizar()
+        If BackgroundWorker1.IsBusy Then Exit Sub
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         ' RunWorkerAsync throws if the previous load has not finished yet.
         BackgroundWorker1.RunWorkerAsync()
@@ -137,7 +138,7 @@ Public Class CuentaCorrienteVendedores
 
 
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 
