@@ -89,10 +89,12 @@ Partial Public Class DMAnalisisXcanal
     ''' </summary>
     Public Sub hilo_inicio()
         Try
-            fechaIni = deFechaInicio.EditValue
-            fechaFin = deFechaFin.EditValue
             Dim consulta As String = ""
             Dim consulta2 As String = ""
+            Dim idCliente As Integer = 0
+            Me.Invoke(New Windows.Forms.MethodInvoker(Sub()
+            fechaIni = deFechaInicio.EditValue
+            fechaFin = deFechaFin.EditValue
 
 
             ' consulta filters on the aliased branch and channel columns; consulta2 filters on
@@ -127,7 +129,10 @@ Partial Public Class DMAnalisisXcanal
             End If
 
             ' Val returns 0 for empty or non-numeric text, so no chosen client is passed as 0.
-            TB = VentasBI_BL.DMAnalisisXcanal(fechaIni, fechaFin, consulta, CInt(Val(cboClientes.Codigo)), consulta2)
+            idCliente = CInt(Val(cboClientes.Codigo))
+            End Sub))
+
+            TB = VentasBI_BL.DMAnalisisXcanal(fechaIni, fechaFin, consulta, idCliente, consulta2)
 
         Catch ex As Exception
             msg_error = ex.Message
@@ -159,6 +164,7 @@ Partial Public Class DMAnalisisXcanal
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msg_error, My.Resources.problema)
             ' Cleared so the next search does not report this error again.
             msg_error = ""
+            TB = New DataTable
         Else
             TB.AcceptChanges()
         End If
@@ -206,7 +212,7 @@ Partial Public Class DMAnalisisXcanal
 
             Dim DS As New DataSet
             Dim DR As DataRow = Nothing
-            Dim Rep As String = My.Computer.FileSystem.GetTempFileName + "_repx"
+            Dim Rep As String = ""
             Dim Tabla As New DataTable
 
             Dim rpt As New RPTComercial_BL
@@ -242,15 +248,20 @@ Partial Public Class DMAnalisisXcanal
 
             Tabla = Plantilla_BL.Lista_CB(5014, "S")
 
-            If IsNothing(Tabla) Or Tabla.Rows.Count = 0 Then
+            If IsNothing(Tabla) OrElse Tabla.Rows.Count = 0 Then
                 AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continuar.", "", My.Resources.problema)
                 Exit Sub
             End If
 
             ' The template layout is stored as text in the archivo column. It is written to a
             ' temporary file because LoadLayout is given a path.
-            File.WriteAllText(Rep, Tabla.Rows(0).Item("archivo"))
-            reporte.LoadLayout(Rep)
+            Rep = My.Computer.FileSystem.GetTempFileName
+            Try
+                File.WriteAllText(Rep, Tabla.Rows(0).Item("archivo"))
+                reporte.LoadLayout(Rep)
+            Finally
+                File.Delete(Rep)
+            End Try
             reporte.DataSource = DS
             ' Replaces the connection stored in the template with the system's current connection.
             reporte.SqlConnection1.ConnectionString = General.Conexion
