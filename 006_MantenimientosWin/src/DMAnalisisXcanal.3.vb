@@ -63,9 +63,15 @@ Partial Public Class DMAnalisisXcanal
 
                 ' The layout goes to a file and is read back, because the entity stores the XML
                 ' text, not a path.
-                Dim Archivo As String = My.Computer.FileSystem.GetTempFileName & ".xml"
-                PivotGridControl1.SaveLayoutToXml(Archivo)
-                Entidad.Archivo = IO.File.ReadAllText(Archivo)
+                Dim Temporal As String = My.Computer.FileSystem.GetTempFileName
+                Dim Archivo As String = Temporal & ".xml"
+                Try
+                    PivotGridControl1.SaveLayoutToXml(Archivo)
+                    Entidad.Archivo = IO.File.ReadAllText(Archivo)
+                Finally
+                    IO.File.Delete(Archivo)
+                    IO.File.Delete(Temporal)
+                End Try
 
                 Dim res As Boolean = BLPlantillas.Agregar(Entidad)
                 If res = True Then
