@@ -107,6 +107,11 @@ Partial Public Class DMClientes
 
     Public Sub hilo_inicio()
         Try
+            Dim item, filtro_ubigeo As String
+            Dim cliente As Double
+            item = ""
+            filtro_ubigeo = ""
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub()
             '' Obtener Fechas
 
             fechaIni = deFechaInicio.EditValue
@@ -115,9 +120,6 @@ Partial Public Class DMClientes
             '' Llenar Grilla
 
 
-            Dim item, filtro_ubigeo As String
-            item = ""
-            filtro_ubigeo = ""
             If Not cboTemporada.Descripcion = "" Then
 
                 item += "  and x.item  = '" & TextoSQL(cboTemporada.Descripcion) & "' "
@@ -176,7 +178,10 @@ Partial Public Class DMClientes
                 filtro_ubigeo += " and  zona ='" & TextoSQL(cbZona.Text) & "' "
             End If
 
-            TB = VentasBI_BL.DMClientes(fechaIni, fechaFin, item, Val(cboClientes.Codigo), filtro_ubigeo)
+            cliente = Val(cboClientes.Codigo)
+            End Sub))
+
+            TB = VentasBI_BL.DMClientes(fechaIni, fechaFin, item, cliente, filtro_ubigeo)
 
         Catch ex As Exception
             msg_error = ex.Message
@@ -254,7 +259,7 @@ Partial Public Class DMClientes
                 row1.Item("fecha_inicio") = deFechaInicio.EditValue
                 row1.Item("fecha_fin") = deFechaFin.EditValue
                 row1.Item("fecha_emision") = row.Item("fecha_documento2")
-                row1.Item("cliente") = cboClientes.Tabla.Rows(0).Item("persona")
+                row1.Item("cliente") = If(cboClientes.Tabla IsNot Nothing AndAlso cboClientes.Tabla.Rows.Count > 0, cboClientes.Tabla.Rows(0).Item("persona"), DBNull.Value)
                 row1.Item("cantidad") = row.Item("cantidad")
                 row1.Item("importe_total") = row.Item("importe_total")
 
@@ -268,7 +273,7 @@ Partial Public Class DMClientes
 
             dt = Plantilla_BL.Lista_CB(5014, "S")
 
-            If IsNothing(dt) Or dt.Rows.Count = 0 Then
+            If IsNothing(dt) OrElse dt.Rows.Count = 0 Then
                 AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continuar.", "", My.Resources.problema)
                 Exit Sub
             End If
