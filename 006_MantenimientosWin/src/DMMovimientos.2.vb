@@ -64,8 +64,10 @@ Partial Public Class DMMovimientos
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Buscar_Incio()
+        If BackgroundWorker1.CancellationPending Then e.Cancel = True
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed Then Exit Sub
         Buscar_Fin()
     End Sub
 
