@@ -131,7 +131,7 @@ Public Class DMProfundidadGV
                     'OJO: Si eltipo de dato de la columna es numerico y deseamos dejar los 0 delante lo debemos tratar 
                     'como String ya que si no eliminara automaticamente estos
                     If objColumn.DataType Is [Type].GetType("System.String") And FirstColumnNameHasNoDelimiter Then
-                        strLine = strLine & """" & objDataRow(intIdx).ToString() & """" & strDelimiter
+                        strLine = strLine & """" & objDataRow(intIdx).ToString().Replace("""", """""") & """" & strDelimiter
                     Else
                         strLine = strLine & objDataRow(intIdx).ToString() & strDelimiter
                     End If
@@ -151,10 +151,11 @@ Public Class DMProfundidadGV
             Process.Start(strArchivo)
             Return True
         Catch ex As Exception
-            ' Any failure while writing or launching the file returns False without showing an
-            ' alert.
+            ' Any failure while writing or launching the file shows an alert and returns False.
+            AlertControl1.Show(Me, "Error", ex.Message, "", My.Resources.problema)
             Return False
         Finally
+            If objStreamWriter IsNot Nothing Then objStreamWriter.Close()
             objStreamWriter = Nothing
         End Try
     End Function
@@ -180,6 +181,7 @@ Public Class DMProfundidadGV
 
     End Sub
     Public Sub actualizar()
+        If Me.hiloDatos.IsBusy Then Exit Sub
         beProgreso.Visibility = BarItemVisibility.Always
         bloqueaBotones(False)
         ' RunWorkerAsync throws if the worker is already busy. The bar buttons stay disabled from
