@@ -715,7 +715,7 @@ Partial Class DMTXD_B2B
         '
         Me.PivotGridField37.AreaIndex = 0
         Me.PivotGridField37.Caption = "Mes"
-        Me.PivotGridField37.FieldName = "canal"
+        Me.PivotGridField37.FieldName = "mes"
         Me.PivotGridField37.Name = "PivotGridField37"
         '
         'PivotGridField36
