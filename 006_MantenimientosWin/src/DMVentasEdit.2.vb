@@ -108,6 +108,8 @@ Partial Public Class DMVentasEdit
         If hiloDatos.IsBusy Then
 
         Else
+            fechaInicioCarga = deFechaInicio.EditValue
+            fechaFinCarga = deFechaFin.EditValue
             hiloDatos.RunWorkerAsync()
 
         End If
@@ -153,13 +155,16 @@ Partial Public Class DMVentasEdit
 
     End Sub
 
+    Private fechaInicioCarga As Object
+    Private fechaFinCarga As Object
+
     ''' <summary>
     ''' Runs on the worker thread. A failure is not shown here; its message is stored in msg_error
     ''' for actualizar_fin to report, and TB_DetalleDM keeps whatever it held before.
     ''' </summary>
     Sub actualizar_inicio()
         Try
-            TB_DetalleDM = DMDetalle(deFechaInicio.EditValue, deFechaFin.EditValue)
+            TB_DetalleDM = DMDetalle(fechaInicioCarga, fechaFinCarga)
         Catch ex As Exception
             msg_error = ex.Message
         End Try
