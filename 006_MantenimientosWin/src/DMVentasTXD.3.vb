@@ -27,8 +27,9 @@ Partial Public Class DMVentasTXD
 
     Public Sub GuardaPlantilla()
         Dim Be As New TelviZo.BusinessEntities.PlantillaERP_BE
-        Dim f As PlantillaXML_Edit
-        Dim Archivoxml As String
+        Dim f As PlantillaXML_Edit = Nothing
+        Dim Archivoxml As String = Nothing
+        Dim ArchivoTmp As String = Nothing
 
 
         Try
@@ -39,7 +40,8 @@ Partial Public Class DMVentasTXD
             ' If the dialog is cancelled, no layout is captured and nothing is stored.
             If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-                Archivoxml = My.Computer.FileSystem.GetTempFileName() + ".xml"
+                ArchivoTmp = My.Computer.FileSystem.GetTempFileName()
+                Archivoxml = ArchivoTmp + ".xml"
                 ' SaveLayoutToXml writes to a file path, so the layout is written to a temp file
                 ' and read back as text.
                 Me.PivotGridControl1.SaveLayoutToXml(Archivoxml)
@@ -56,6 +58,10 @@ Partial Public Class DMVentasTXD
 
         Catch ex As Exception
             AlertControl1.Show(Me, "Consulte a Sistemas", ex.Message, My.Resources.problema)
+        Finally
+            If f IsNot Nothing Then f.Dispose()
+            If ArchivoTmp IsNot Nothing AndAlso System.IO.File.Exists(ArchivoTmp) Then System.IO.File.Delete(ArchivoTmp)
+            If Archivoxml IsNot Nothing AndAlso System.IO.File.Exists(Archivoxml) Then System.IO.File.Delete(Archivoxml)
         End Try
     End Sub
 
