@@ -248,6 +248,7 @@ Public Class DMVentasTXD_B2B
 
         If ventana.Tag = 1 Then
         End If
+        ventana.Dispose()
     End Sub
 
     Private Sub BarLargeButtonItem1_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProcesar.ItemClick
