@@ -31,6 +31,7 @@ Public Class DashboardBA
     Private TBResumen As New DataTable
 
     Private Msje_Error As String
+    Private IdPlanConsulta As Object
 
 #Region "Metodos Generales"
     Sub Valida_Usuario()
@@ -73,6 +74,7 @@ Public Class DashboardBA
             ' succeeds or fails.
             beprogres.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
 
+            IdPlanConsulta = cboPlanBA.EditValue
             bwActualizar.RunWorkerAsync()
 
         Catch ex As Exception
@@ -88,10 +90,10 @@ Public Class DashboardBA
         Msje_Error = ""
         Try
             ' If one query fails, the ones after it are skipped.
-            TBNroPadresFase = BL.TraerNroPadresFase(" a.idplan = " & cboPlanBA.EditValue)
-            TBSeguimiento = BL.TraerSeguimientoBA(" a.idplan = " & cboPlanBA.EditValue)
-            TBPresupuesto = BL.TraerpresupuestoBA(" a.idplan = " & cboPlanBA.EditValue)
-            TBResumen = BL.TraerResumenBA(" a.idplan = " & cboPlanBA.EditValue)
+            TBNroPadresFase = BL.TraerNroPadresFase(" a.idplan = " & IdPlanConsulta)
+            TBSeguimiento = BL.TraerSeguimientoBA(" a.idplan = " & IdPlanConsulta)
+            TBPresupuesto = BL.TraerpresupuestoBA(" a.idplan = " & IdPlanConsulta)
+            TBResumen = BL.TraerResumenBA(" a.idplan = " & IdPlanConsulta)
         Catch ex As Exception
             Msje_Error = ex.Message
         End Try
