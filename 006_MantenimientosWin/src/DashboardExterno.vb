@@ -24,6 +24,7 @@ Public Class DashboardExterno
         If DW.Tag = "1" Then
             actualizar()
         End If
+        DW.Dispose()
     End Sub
 
     Public Sub editar()
