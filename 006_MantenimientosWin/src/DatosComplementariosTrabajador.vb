@@ -109,6 +109,7 @@ Public Class DatosComplementariosTrabajador
 
 
                 frm.ShowDialog()
+                frm.Dispose()
                 ' Reloads after the dialog closes, whatever its result, so saved changes show in
                 ' the grid.
                 Actualizar()
