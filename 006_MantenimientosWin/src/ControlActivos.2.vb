@@ -11,7 +11,6 @@ Partial Public Class ControlActivos
         ' keeps the form open while the query runs.
         If BackgroundWorker1.IsBusy Then
             If MessageBox.Show("¿Desea Cancelar la Consulta?", "Salir", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
-                BackgroundWorker1.WorkerSupportsCancellation = True
                 BackgroundWorker1.CancelAsync()
                 Return
             Else

@@ -152,10 +152,6 @@ Public Class CorteInventario
 
     End Sub
 
-    Private Sub deFecha_EditValueChanging(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ChangingEventArgs) Handles deFecha.EditValueChanging
-
-    End Sub
-
     Private Sub deFecha_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deFecha.EditValueChanged
         If Not isInicio Then
             Actualizar()
