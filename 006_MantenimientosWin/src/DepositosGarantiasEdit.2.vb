@@ -231,17 +231,17 @@ Partial Public Class DepositosGarantiasEdit
 
     Sub grabar_voucher()
 
-        ' An exception here is shown and swallowed, so grabar still goes on to save with whatever
+        ' An exception here is shown and passed on, so grabar does not save with whatever
         ' BEVou holds.
         Try
             ' Only options 1, 2 and 3 fill the voucher. Any other value leaves BEVou as it was.
             Select Case rgTipo.EditValue
                 Case 1
                     BEVou.IdVoucher = 0
-                    ' The period comes from the current date, while Fecha comes from the emission
-                    ' date. A voucher entered for another month keeps today's period.
-                    BEVou.Anio = Now.Year
-                    BEVou.Mes = Now.Month
+                    ' The period and Fecha both come from the emission date. An empty date takes today's
+                    ' period.
+                    BEVou.Anio = CDate(If(deFechaEmision.EditValue, Now)).Year
+                    BEVou.Mes = CDate(If(deFechaEmision.EditValue, Now)).Month
                     BEVou.Codigo_Libro = "004"
                     BEVou.Fecha = deFechaEmision.EditValue
                     BEVou.Glosa = "ANTICIPO"
@@ -278,7 +278,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det.Codigo_Documento = ""
                     Det.Documento = txtNumeroOperacion.EditValue
                     Det.Centro_Costo = ""
-                    Det.DH = "H"
+                    Det.DH = "D"
                     Det.Analitico = Persona_BL.Obtener_Variable(cboVendedor.Tabla.Rows(0).Item("idPersona"), "numero_identidad", "")
 
                     Det.Fecha = deFechaEmision.EditValue
@@ -291,9 +291,9 @@ Partial Public Class DepositosGarantiasEdit
                     Det.Moneda = BEVou.Moneda
 
                     Det.Importe_Soles = importe
-                    ' The soles amount is multiplied by the rate. For example, 100 at a rate of
-                    ' 3.75 gives 375.
-                    Det.Importe_Dolares = importeSoles * BEVou.Tipo_Cambio
+                    ' The soles amount is divided by the rate. For example, 100 at a rate of
+                    ' 3.75 gives about 26.67.
+                    Det.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles / BEVou.Tipo_Cambio)
                     DetallesD.Add(Det)
 
 
@@ -327,19 +327,19 @@ Partial Public Class DepositosGarantiasEdit
                     Det.Moneda = BEVou.Moneda
 
                     Det.Importe_Soles = importeSoles
-                    Det.Importe_Dolares = importeSoles * BEVou.Tipo_Cambio
+                    Det.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles / BEVou.Tipo_Cambio)
 
                     DetallesD.Add(Det)
 
                     BEVou.Detalles = DetallesD
 
-                ' Unlike options 1 and 3, this voucher uses fixed accounts and posts one debit
+                ' Unlike options 1 and 3, this voucher uses fixed accounts. It posts one debit
                 ' line and one credit line for the same amount.
                 Case 2 'regularizar
 
                     BEVou.IdVoucher = 0
-                    BEVou.Anio = Now.Year
-                    BEVou.Mes = Now.Month
+                    BEVou.Anio = CDate(If(deFechaEmision.EditValue, Now)).Year
+                    BEVou.Mes = CDate(If(deFechaEmision.EditValue, Now)).Month
                     BEVou.Codigo_Libro = "004"
                     BEVou.Fecha = deFechaEmision.EditValue
                     BEVou.Glosa = "REGULARIZACION"
@@ -386,7 +386,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det_.Moneda = BEVou.Moneda
 
                     Det_.Importe_Soles = importe_
-                    Det_.Importe_Dolares = importeSoles_ * BEVou.Tipo_Cambio
+                    Det_.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles_ / BEVou.Tipo_Cambio)
                     DetallesD_.Add(Det_)
 
 
@@ -418,7 +418,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det_.Moneda = BEVou.Moneda
 
                     Det_.Importe_Soles = importeSoles_
-                    Det_.Importe_Dolares = importeSoles_ * BEVou.Tipo_Cambio
+                    Det_.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles_ / BEVou.Tipo_Cambio)
 
                     DetallesD_.Add(Det_)
 
@@ -428,8 +428,8 @@ Partial Public Class DepositosGarantiasEdit
                 Case 3
 
                     BEVou.IdVoucher = 0
-                    BEVou.Anio = Now.Year
-                    BEVou.Mes = Now.Month
+                    BEVou.Anio = CDate(If(deFechaEmision.EditValue, Now)).Year
+                    BEVou.Mes = CDate(If(deFechaEmision.EditValue, Now)).Month
                     BEVou.Codigo_Libro = "004"
                     BEVou.Fecha = deFechaEmision.EditValue
                     BEVou.Glosa = "ANTICIPO"
@@ -464,7 +464,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det_2.Codigo_Documento = ""
                     Det_2.Documento = txtNumeroOperacion.EditValue
                     Det_2.Centro_Costo = ""
-                    Det_2.DH = "H"
+                    Det_2.DH = "D"
                     Det_2.Analitico = Persona_BL.Obtener_Variable(cboVendedor.Tabla.Rows(0).Item("idPersona"), "numero_identidad", "")
 
                     Det_2.Fecha = deFechaEmision.EditValue
@@ -477,7 +477,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det_2.Moneda = BEVou.Moneda
 
                     Det_2.Importe_Soles = importe_2
-                    Det_2.Importe_Dolares = importeSoles_2 * BEVou.Tipo_Cambio
+                    Det_2.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles_2 / BEVou.Tipo_Cambio)
                     DetallesD_2.Add(Det_2)
 
 
@@ -509,7 +509,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det_2.Moneda = BEVou.Moneda
 
                     Det_2.Importe_Soles = importeSoles_2
-                    Det_2.Importe_Dolares = importeSoles_2 * BEVou.Tipo_Cambio
+                    Det_2.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles_2 / BEVou.Tipo_Cambio)
 
                     DetallesD_2.Add(Det_2)
 
@@ -520,6 +520,7 @@ Partial Public Class DepositosGarantiasEdit
 
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            Throw
         End Try
 
 

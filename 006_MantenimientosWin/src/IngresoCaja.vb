@@ -290,9 +290,9 @@ Public Class IngresoCaja
             Select Case rgTipo.EditValue
                 Case 1
                     BEVou.IdVoucher = 0
-                    ' Year and month come from today, not from the emission date.
-                    BEVou.Anio = Now.Year
-                    BEVou.Mes = Now.Month
+                    ' Year and month come from the emission date (today's when it is empty).
+                    BEVou.Anio = CDate(If(deFechaEmision.EditValue, Now)).Year
+                    BEVou.Mes = CDate(If(deFechaEmision.EditValue, Now)).Month
                     BEVou.Codigo_Libro = "022"
                     BEVou.Fecha = deFechaEmision.EditValue
                     BEVou.Glosa = "ANTICIPO"
@@ -390,8 +390,8 @@ Public Class IngresoCaja
                 Case 2
                     'regularizacion
                     BEVou.IdVoucher = 0
-                    BEVou.Anio = Now.Year
-                    BEVou.Mes = Now.Month
+                    BEVou.Anio = CDate(If(deFechaEmision.EditValue, Now)).Year
+                    BEVou.Mes = CDate(If(deFechaEmision.EditValue, Now)).Month
                     BEVou.Codigo_Libro = "022"
                     BEVou.Fecha = deFechaEmision.EditValue
                     BEVou.Glosa = "REGULARIZACION"

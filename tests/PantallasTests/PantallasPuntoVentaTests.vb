@@ -302,7 +302,8 @@ Public Class PantallasPuntoVentaTests
     End Sub
 
     ''' <summary>A new deposit in guarantee (DepositosGarantiasEdit > Guardar): the customer's address in Dirección, the deposit saved with its
-    ''' cash income at the register.</summary>
+    ''' cash income at the register, and its advance's voucher in the emission date's period, the bank's debit against the advance's credit, in
+    ''' dollars at the rate.</summary>
     <Fact>
     Public Sub Deposito_en_garantia_nuevo_se_graba()
         Dim glosa = "DEPOSITO " & Guid.NewGuid().ToString("N").Substring(0, 8)
@@ -313,7 +314,7 @@ Public Class PantallasPuntoVentaTests
             Ctl(pantalla, "cboGarantia").Codigo = "2"
             Ctl(pantalla, "txtImportePrestamo").EditValue = 150D
             Ctl(pantalla, "txtGlosa").EditValue = glosa
-            Ctl(pantalla, "deFechaEmision").EditValue = Today
+            Ctl(pantalla, "deFechaEmision").EditValue = Today.AddMonths(-1)
             Dim cajas As DataTable = Ctl(pantalla, "cbCaja").Properties.DataSource
             Ctl(pantalla, "cbCaja").EditValue = cajas.Select("descripcion = 'CAJA 1 TIENDA DEMO'")(0)("indice")
             Ctl(pantalla, "txtNumeroOperacion").EditValue = "OP-42"
@@ -321,6 +322,11 @@ Public Class PantallasPuntoVentaTests
             Confirmando(Sub() Ctl(pantalla, "btnGuardar").PerformClick())
         End Using
         Assert.Equal(150D, CDec(Ejecutar("SELECT importe FROM deposito_garantia WHERE glosa = @g AND idpersona = 15", "@g", glosa)))
+        Dim idv = Ejecutar("SELECT idvoucher FROM deposito_garantia WHERE glosa = @g AND idpersona = 15", "@g", glosa)
+        Assert.Equal(Today.AddMonths(-1).Year * 100 + Today.AddMonths(-1).Month, CInt(Ejecutar("SELECT anio * 100 + mes FROM voucher WHERE idvoucher = @v", "@v", idv)))
+        Assert.Equal("N", CStr(Ejecutar("SELECT asiento_descuadrado FROM voucher WHERE idvoucher = @v", "@v", idv)))
+        Assert.Equal(Math.Round(150D / CDec(Ejecutar("SELECT tipo_cambio FROM voucher WHERE idvoucher = @v", "@v", idv)), 2),
+                     CDec(Ejecutar("SELECT importe_dolares FROM voucher_detalle WHERE idvoucher = @v AND secuencia_origen = 1", "@v", idv)))
     End Sub
 
     ''' <summary>The credit note of a sale (VentaRapidaNuevaNCLocal opened with the sale): the customer's panel, its lines and the four kinds
