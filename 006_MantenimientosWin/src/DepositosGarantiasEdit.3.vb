@@ -137,7 +137,8 @@ Partial Public Class DepositosGarantiasEdit
                     Next
                 Else
                     Dim row As DataRow = TBDet.NewRow
-                    row.Item("secuencia") = TBDet.Rows.Count + 1
+                    Dim maxSec As Object = TBDet.Compute("MAX(secuencia)", "")
+                    row.Item("secuencia") = If(IsDBNull(maxSec), 0, CInt(maxSec)) + 1
                     row.Item("codigo_producto") = dr.Item("codigo_producto")
                     row.Item("producto") = dr.Item("producto")
                     row.Item("codigo_unimed") = dr.Item("codigo_unimed")
