@@ -127,12 +127,13 @@ Partial Public Class DepositosGarantiasEdit
                         If TBPresentaciones.Rows.Count > 0 Then
                             For Each fila2 As DataRow In TBPresentaciones.Rows
                                 If fila2.Item("flag_predeterminado") <> "S" Then
-                                    ' Example: a quantity of 50 with a factor of 12 adds 4.1666 to
-                                    ' cajas, which Fix later cuts to 4 boxes, and 50 Mod 12 gives
-                                    ' 2 loose bottles. Only presentations not flagged "S" as the
-                                    ' default are used.
-                                    cajas += fila.Item("cantidad") / fila2.Item("factor_alm_multiplica_por")
+                                    ' Example: a quantity of 50 with a factor of 12 sets cajas to
+                                    ' 4.1666, which Fix later cuts to 4 boxes, and 50 Mod 12 gives
+                                    ' 2 loose bottles. Only the first presentation not flagged "S"
+                                    ' as the default is used.
+                                    cajas = fila.Item("cantidad") / fila2.Item("factor_alm_multiplica_por")
                                     bot = fila.Item("cantidad") Mod fila2.Item("factor_alm_multiplica_por")
+                                    Exit For
                                 End If
                             Next
                             fila.Item("cajas") = Fix(cajas)
