@@ -133,7 +133,7 @@ Public Class DescuentoPreferenciales
         ' msg_error is only set when the load throws. Nothing compares equal to "" in VB, so an
         ' untouched field counts as success.
         If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
+            AlertControl1.Show(Me, "Error", "No se pudo cargar la lista de registros", msg_error, My.Resources.problema)
             msg_error = ""
         Else
             gcPrincipal.DataSource = TB
