@@ -154,7 +154,8 @@ Public Class DescuentosPreferenciales2Edit
                 'verificar que cada categoria tenga un %
                 For Each cat In TBCategorias.AsEnumerable.Where(Function(catRow) catRow("codigo_marca") = row("codigo_marca"))
                     If IsDBNull(cat("porc_descuento")) OrElse cat("porc_descuento") = 0 Then
-                        'al menos una categoria debe tener %
+                        'todas las categorias deben tener %
+                        continuar = False
                         Exit For
                     End If
                 Next
@@ -501,7 +502,7 @@ Public Class DescuentosPreferenciales2Edit
                 End If
 
                 gvCategoriasItem.DeleteSelectedRows()
-                TB.AcceptChanges()
+                TBCaracteristicas.AcceptChanges()
 
                 If idCaracteristica > 0 Then
                     'borrar cats
@@ -516,8 +517,8 @@ Public Class DescuentosPreferenciales2Edit
                 gvCategoriasItem.RefreshData()
 
                 'Bug #2084 Se deseleccionan todas las filas -->> Necesita refrescar los descuentos de las categorias
-                If gvCategoriasItem.GetSelectedRows.Length > 0 Then
-                    FiltraCategoria(gvCategoriasItem.GetSelectedRows(0))
+                If gvPrincipal.GetSelectedRows.Length > 0 Then
+                    FiltraCategoria(gvPrincipal.GetSelectedRows(0))
                 End If
 
             End If
