@@ -238,7 +238,7 @@ Public Class DescuentosPreferencialesEdit
 
     Private Sub btnEliminar2_Click(sender As Object, e As EventArgs) Handles btnEliminar2.Click
         ' Only a focused row whose store code is above zero can be deleted.
-        If gvPrincipal.GetFocusedRowCellValue("codigo_marca") > 0 Then
+        If Not IsDBNull(gvPrincipal.GetFocusedRowCellValue("codigo_marca")) AndAlso gvPrincipal.GetFocusedRowCellValue("codigo_marca") > 0 Then
             If (MessageBox.Show("Eliminar el Registro", "Eliminar", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes) Then
                 Me.AlertControl1.Show(Me, "Eliminado", "Se elimino el Registro", "ok", My.Resources.ok)
                 gvPrincipal.DeleteSelectedRows()
