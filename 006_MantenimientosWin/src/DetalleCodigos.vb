@@ -78,7 +78,7 @@ Public Class DetalleCodigos
     Private Sub btnImportar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportar.ItemClick
         Try 'Importamos el detalle de productos desde excel
 
-            Dim fMuestra As New DetalleProductosImportar
+            Using fMuestra As New DetalleProductosImportar
             fMuestra.Entity = "Detalle Productos"
             fMuestra.ShowDialog()
 
@@ -95,8 +95,9 @@ Public Class DetalleCodigos
                 gvPrincipal.BestFitColumns()
 
             End If
+            End Using
         Catch ex As Exception
-            Me.AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.Resources.problema)
+            Me.AlertControl1.Show(Me, "Error", ex.Message, "error", My.Resources.Resources.problema)
         End Try
 
     End Sub
