@@ -157,7 +157,7 @@ Public Class DetalleIngresoOC
         End If
 
 
-        If Me.txtNumeroDocumentoFactura.EditValue = 0 Then
+        If Val(Me.txtNumeroDocumentoFactura.EditValue) = 0 Then
             AlertControl1.Show(Me, "Denegado", "Debe ingresar un Numero de Documento", "", My.Resources.problema)
             rpta = True
         End If
