@@ -94,6 +94,7 @@ Public Class DetalleProductosImportar
     ''' </summary>
     Public Sub Hoja2_Fin()
         mpProgreso.Visible = False
+        WizardPage2.AllowBack = True
         ValidarHoja2()
     End Sub
     ''' <summary>
@@ -127,6 +128,9 @@ Public Class DetalleProductosImportar
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            TB = Nothing
+        End If
         Hoja2_Fin()
     End Sub
 

@@ -76,7 +76,7 @@ Public Class LiquidacionTortevexImportar
             AlertControl1.Show(Me, "No se encontro el archivo", "No se pudo leer el archivo : " & txtNombreArchivo.EditValue, "Error", My.Resources.problema)
             Exit Sub
         End If
-        ' Back stays locked once reading starts, so the user cannot change the file mid-load.
+        ' Back is locked while reading, so the user cannot change the file mid-load.
         WizardPage2.AllowBack = False
         mpProgreso.Visible = True
         BackgroundWorker1.RunWorkerAsync()
@@ -89,6 +89,7 @@ Public Class LiquidacionTortevexImportar
     End Sub
     Public Sub Hoja2_Fin()
         mpProgreso.Visible = False
+        WizardPage2.AllowBack = True
         ValidarHoja2()
     End Sub
     Public Sub ValidarHoja2()
@@ -112,6 +113,9 @@ Public Class LiquidacionTortevexImportar
         Hoja2_Inicio()
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            TB = Nothing
+        End If
         Hoja2_Fin()
     End Sub
 

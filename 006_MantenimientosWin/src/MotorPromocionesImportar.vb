@@ -126,6 +126,7 @@ Public Class MotorPromocionesImportar
     ''' </summary>
     Sub Hoja2_Fin()
         mpProgreso.Visible = False
+        WizardPage2.AllowBack = True
 
         ValidarHoja2()
 
@@ -164,6 +165,9 @@ Public Class MotorPromocionesImportar
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            TB = Nothing
+        End If
         Hoja2_Fin()
     End Sub
 

@@ -96,6 +96,7 @@ Public Class PedidosTortevexImportar
 
     Public Sub Hoja2_Fin()
         mpProgreso.Visible = False
+        WizardPage2.AllowBack = True
         Me.ValidarHoja2()
     End Sub
 
@@ -131,6 +132,9 @@ Public Class PedidosTortevexImportar
     ''' This runs on the UI thread, so Hoja2_Fin may touch controls.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            TB = Nothing
+        End If
         Hoja2_Fin()
     End Sub
 

@@ -109,6 +109,7 @@ Public Class SkuClientesImportar
     End Sub
     Sub Hoja2_Fin()
         mpProgreso.Visible = False
+        WizardPage2.AllowBack = True
         ValidarHoja2()
     End Sub
 
@@ -142,6 +143,9 @@ Public Class SkuClientesImportar
         Hoja2_Inicio()
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            TB = Nothing
+        End If
         Hoja2_Fin()
     End Sub
 
