@@ -122,7 +122,7 @@ Public Class DistribucionCentroCosto
         ' sequence number is per item, not per table.
         GridView1.SetRowCellValue(e.RowHandle, "secuencia", GridView1.RowCount + 1)
         GridView1.SetRowCellValue(e.RowHandle, "partida", "")
-        GridView1.SetRowCellValue(e.RowHandle, "idalmacen", 0)
+        GridView1.SetRowCellValue(e.RowHandle, "idalmacen", _idalmacen)
         GridView1.SetRowCellValue(e.RowHandle, "centro_costo", "")
         GridView1.SetRowCellValue(e.RowHandle, "idproyecto", 0)
         GridView1.SetRowCellValue(e.RowHandle, "fecha_entrega", Now.Date)
