@@ -24,7 +24,7 @@ Public Class DistribucionUnidades
     Public Property IdOrden As Integer
     Public Property IdAlmacen As Integer
     Public Property NroOrden As Integer
-    Public Property CantidadProducos As Integer
+    Public Property CantidadProducos As Decimal
     Public Property CantiOC As Decimal
     Public Property codigo_Producto As String
     Public Property cantidad_atendida As Decimal
@@ -94,8 +94,9 @@ Public Class DistribucionUnidades
 
                 _Producto("idorden") = IdOrden
                 _Producto("codigo_producto") = codigo_Producto
-                ' Secuencia is the row count plus one at the moment of adding.
-                _Producto("secuencia") = TB_DistTRF.Rows.Count + 1
+                ' Secuencia is one above the highest secuencia at the moment of adding.
+                Dim maxSec As Object = TB_DistTRF.Compute("MAX(secuencia)", "")
+                _Producto("secuencia") = If(IsDBNull(maxSec), 0, CInt(maxSec)) + 1
                 _Producto("idempresa") = _ProductoAux("idempresa")
                 ' Setting the combo's EditValue is how the display text is resolved. It leaves the
                 ' combos on the last imported row's company and brand.
@@ -114,7 +115,8 @@ Public Class DistribucionUnidades
                 Dim tb As DataTable
                 ' Quotes are doubled to keep the name inside the filter literal. If several
                 ' categories match, the last one wins. If none match, idcategoria stays unset and
-                ' IdCategoria keeps the previous row's value.
+                ' no line is looked up.
+                IdCategoria = ""
                 tb = FamiliaCategoria_BL.Lista_Todas_CB("CATEGORIA= UPPER('" & _ProductoAux("categoria").ToString.Replace("'", "''") & "')")
                 For Each _dr As DataRow In tb.Rows
                     _Producto("idcategoria") = _dr("idcategoria")
@@ -122,21 +124,23 @@ Public Class DistribucionUnidades
 
                 Next
                 Dim tblin As DataTable
-                tblin = FamiliaLinea_BL.Lista_Todas_Lineas("and LINEA= UPPER('" & _ProductoAux("linea").ToString.Replace("'", "''") & "') and IDCATEGORIA=" & IdCategoria, False)
-                For Each _dr2 As DataRow In tblin.Rows
-                    _Producto("idlinea") = _dr2("idlinea")
-                Next
+                If IdCategoria <> "" Then
+                    tblin = FamiliaLinea_BL.Lista_Todas_Lineas("and LINEA= UPPER('" & _ProductoAux("linea").ToString.Replace("'", "''") & "') and IDCATEGORIA=" & IdCategoria, False)
+                    For Each _dr2 As DataRow In tblin.Rows
+                        _Producto("idlinea") = _dr2("idlinea")
+                    Next
+                End If
                 TB_DistTRF.Rows.Add(_Producto)
             Next
         End If
 
 
-        ' The property is Integer, so each addition rounds the running total to a whole number.
-        ' The result is passed to the import screen as CantProductos.
-        CantidadProducos = 0
+        ' The summed total is passed to the import screen as CantProductos.
+        Dim totalProductos As Decimal = 0
         For Each _Producto As DataRow In TB_DistTRF.Rows
-            CantidadProducos = CantidadProducos + _Producto("cantidad")
+            totalProductos = totalProductos + _Producto("cantidad")
         Next
+        CantidadProducos = totalProductos
 
         gcPrincipal.DataSource = TB_DistTRF
         gvPrincipal.RefreshData()
@@ -172,10 +176,12 @@ Public Class DistribucionUnidades
 
         Dim Distribucion_Unidades As New Compras_Orden_Detalle_Dist_Unidades_BE
         Dim sRPT As Boolean
-        sRPT = Compra_Orden_BL.Eliminar_Compras_Orden_Detalle_Dist_Unidades(IdOrden, codigo_Producto)
         For Each _Producto As DataRow In TB_DistTRF.Rows
             _Producto("cantidad") = _Producto("cantidad")
+            Dim chkCategoria As Integer = CInt(_Producto("IDCATEGORIA"))
+            Dim chkLinea As Integer = CInt(_Producto("idlinea"))
         Next
+        sRPT = Compra_Orden_BL.Eliminar_Compras_Orden_Detalle_Dist_Unidades(IdOrden, codigo_Producto)
         Dim Sec As Int32 = 1
 
         Dim NISEG As Boolean
@@ -189,7 +195,8 @@ Public Class DistribucionUnidades
             Distribucion_Unidades.porcentaje = CDec(_Producto("porcentaje"))
             Distribucion_Unidades.responsable = CStr(_Producto("responsable"))
             ' CInt needs IDCATEGORIA and idlinea on every row. An imported row whose category or
-            ' line name found no match would make this throw, and guardar would report the error.
+            ' line name found no match would make the first loop throw before anything is deleted,
+            ' and guardar would report the error.
             Distribucion_Unidades.IDCATEGORIA = CInt(_Producto("IDCATEGORIA"))
             Distribucion_Unidades.idlinea = CInt(_Producto("idlinea"))
             Sec = Sec + 1
@@ -230,6 +237,7 @@ Public Class DistribucionUnidades
             MostrarPreDist()
 
         End If
+        importar_dist.Dispose()
 
     End Sub
     ''' <summary>
@@ -323,7 +331,7 @@ Public Class DistribucionUnidades
         ' Only quantities are compared, even in percentage mode, because CalcularCantidad has
         ' already filled txtCantidad. Example: CantiOC 100 with 70 already assigned rejects a new
         ' 40.
-        If Val(txtCantidad.EditValue) + cantDecimal > CantiOC Then
+        If CDec(txtCantidad.EditValue) + cantDecimal > CantiOC Then
             If rbCantidad.Checked = True Then
                 AlertControl1.Show(Me, "Denegado", "Ingrese una cantidad menor, para que la cantidad total no exceda a la cantidad de Compra.", "", My.Resources.warning)
                 txtCantidad.Focus()
@@ -342,7 +350,10 @@ Public Class DistribucionUnidades
         End If
 
         _Producto = TB_DistTRF.NewRow
-        secuencia = TB_DistTRF.Rows.Count
+        secuencia = 0
+        For Each _dr As DataRow In TB_DistTRF.Rows
+            If CInt(_dr("secuencia")) > secuencia Then secuencia = CInt(_dr("secuencia"))
+        Next
 
         ' This second lookup uses the company that has passed validation, and its result is stored
         ' on the row.
