@@ -159,11 +159,12 @@ Public Class DocManual
 
             End If
 
-            Dim f As New Mensaje_Confirmacion
+            Using fuente As New Font("Arial", 16, FontStyle.Bold)
+            Using f As New Mensaje_Confirmacion
             f.Titulo = "Confirmar"
             f.Mensaje = "¿Esta seguro que es la Fecha del Documento Manual : " & deFecha.Text & "?"
 
-            f.lbMensaje.Font = New Font("Arial", 16, FontStyle.Bold)
+            f.lbMensaje.Font = fuente
             f.lbMensaje.ForeColor = Color.Red
 
             f.ShowDialog()
@@ -179,6 +180,8 @@ Public Class DocManual
                 End If
 
             End If
+            End Using
+            End Using
 
             If CBool(ConfigurationManager.AppSettings.Item("flag_touch_panel")) = True Then
 
@@ -189,6 +192,9 @@ Public Class DocManual
                     Exit Sub
 
                 End If
+
+                Numero_serie = txtSerie_TouchPanel.EditValue
+                Numero_documento = txtNumero_TouchPanel.EditValue
 
                 ' Serie 1 and number 45 give "001-0000045".
                 _Documento = txtSerie_TouchPanel.EditValue.ToString("000") & "-" & txtNumero_TouchPanel.EditValue.ToString("0000000")
@@ -219,8 +225,8 @@ Public Class DocManual
 
                 End If
 
-                ' Only this branch fills Numero_serie and Numero_documento. The series comes from
-                ' cboSeries, not txtSerie.
+                ' Here Numero_serie and Numero_documento are filled from this branch's controls. The
+                ' series comes from cboSeries, not txtSerie.
                 Numero_serie = cboSeries.EditValue
                 Numero_documento = txtNumero.EditValue
                 _Documento = Format(Numero_serie, "000") & "-" & txtNumero.Text
