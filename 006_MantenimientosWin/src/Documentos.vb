@@ -40,7 +40,7 @@ Public Class Documentos
 
         ' "05" is chkEstado's unchecked value, so rows already shown as inactive are not offered
         ' for voiding.
-        If gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
+        If gvPrincipal.GetFocusedRowCellValue("codigo_documento") <> Nothing AndAlso gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
             Dim msg As New Mensaje_Confirmacion
             msg.Titulo = "Pregunta"
             msg.Mensaje = "¿Esta seguro de Anular el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
@@ -212,6 +212,8 @@ Public Class Documentos
     End Sub
 
     Private Sub gcPrincipal_DoubleClick(sender As Object, e As EventArgs) Handles gcPrincipal.DoubleClick
-        editar()
+        If Not hiloDatos.IsBusy Then
+            editar()
+        End If
     End Sub
 End Class
