@@ -171,6 +171,7 @@ Public Class DocumentosEdit
         If FRM.Tag = "1" Then
             traerMotivos()
         End If
+        FRM.Dispose()
     End Sub
 
     Private Sub btnEditar_Click(sender As Object, e As EventArgs) Handles btnEditar.Click
@@ -187,6 +188,7 @@ Public Class DocumentosEdit
             If FRM.Tag = "1" Then
                 traerMotivos()
             End If
+            FRM.Dispose()
         End If
     End Sub
 
