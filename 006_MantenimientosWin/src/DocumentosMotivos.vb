@@ -19,7 +19,7 @@ Public Class DocumentosMotivos
     End Sub
 
     Sub editar()
-        If Me.gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If Me.gvPrincipal.GetFocusedRowCellValue("documento") <> Nothing Then
             Call actualizar()
         End If
     End Sub
@@ -38,7 +38,7 @@ Public Class DocumentosMotivos
     End Sub
 
     Sub eliminar()
-        If Me.gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If Me.gvPrincipal.GetFocusedRowCellValue("documento") <> Nothing Then
             Dim MSG As New Mensaje_Confirmacion
             MSG.Titulo = "Pregunta"
             MSG.Mensaje = "¿Esta seguro de eliminar el documento " & Me.gvPrincipal.GetFocusedRowCellValue("documento") & "?"
