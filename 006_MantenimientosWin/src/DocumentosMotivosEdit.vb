@@ -108,9 +108,9 @@ Public Class DocumentosMotivosEdit
             If band = True Then Exit Sub
             preparar()
 
-            ' An Id of 0 inserts BE as a new reason. Any other Id updates the record that inicio
-            ' loaded into BE.
-            If Id = 0 Then
+            ' An empty Id or an Id of 0 inserts BE as a new reason. Any other Id updates the record
+            ' that inicio loaded into BE.
+            If Id = "" OrElse Id = "0" Then
 
                 If BusinessLogic.Documento_BL.NuevoMotivo(BE) Then
                     AlertControl1.Show(Me, "Éxito", "Se guardon los datos.", "", My.Resources.accept)
