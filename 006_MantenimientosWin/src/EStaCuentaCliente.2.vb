@@ -58,7 +58,7 @@ Partial Public Class EStaCuentaCliente
         Validar_PtoVta()
         TB_FPV = BLFormaPagoComercial.Lista_CB
 
-        deFechaInicio.EditValue = Now
+        deFechaInicio.EditValue = New Date(Now.Year, Now.Month, 1)
         deFechaFin.EditValue = Now
 
         tablaCaja = Cuenta_Banco_POS_BL.Lista_CB(True, "a.flag_pos='S'")

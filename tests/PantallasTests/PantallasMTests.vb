@@ -22,6 +22,8 @@ Public Class PantallasMTests
                 mdi.Show()
                 pantalla.MdiParent = mdi
                 pantalla.Show()
+                ' It opens on the month so far.
+                Assert.Equal(New Date(Today.Year, Today.Month, 1), CDate(Ctl(pantalla, "deFechaInicio").EditValue))
                 Dim fila = DirectCast(pantalla.GetType().GetProperty("GridControl1", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla).DataSource,
                                       DataTable).Select("codigo_movimiento_caja = " & id)(0)
                 Assert.Equal(42.5D, CDec(fila("Total")))
