@@ -68,8 +68,8 @@ Public Class EdicionRapidaDocumentosAlmacen
             End If
         End If
 
-        ' The lock is checked once, on load, against the loaded date. Changing the date later does
-        ' not run it again.
+        ' The lock is checked on load against the loaded date, and again in grabar against the
+        ' date being saved.
         If ConfigurationManager.AppSettings("flag_bloqueo_periodo_dia") = "S" Then
             Dim strPeriodo As Boolean = Util.validaPeriodo(CDate(deFecha.EditValue))
             If strPeriodo = True Then
@@ -92,6 +92,13 @@ Public Class EdicionRapidaDocumentosAlmacen
         Try
             If validar() Then
                 Exit Sub
+            End If
+
+            If ConfigurationManager.AppSettings("flag_bloqueo_periodo_dia") = "S" Then
+                If Util.validaPeriodo(CDate(deFecha.EditValue)) = True Then
+                    AlertControl1.Show(Me, "Denegado", "El periodo se encuentra bloqueado, favor de coordinar con el Jefe del área.", "", My.Resources.warning)
+                    Exit Sub
+                End If
             End If
 
             ' This runs before any field is copied into BE, so a refusal leaves the loaded header
@@ -157,7 +164,7 @@ Public Class EdicionRapidaDocumentosAlmacen
             Flag_error = True
         End If
 
-        If txtNumeroDocumento.EditValue = 0 Then
+        If Val(txtNumeroDocumento.Text) = 0 Then
             AlertControl1.Show(Me, "Denegado", "Debe ingresar un numero de documento.", "", My.Resources.problema)
             Flag_error = True
         End If
