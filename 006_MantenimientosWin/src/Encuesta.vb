@@ -21,7 +21,7 @@ Public Class Encuesta
             ElseIf DR.Item("idtipopregunta") = 2 Then
                 ' For a two-choice question the text of the choice (valor1 or valor2) is stored,
                 ' not its value 1 or 2.
-                Respuesta = RadioGroup1.Properties.Items(RadioGroup1.SelectedIndex).Description
+                Respuesta = If(RadioGroup1.SelectedIndex >= 0, RadioGroup1.Properties.Items(RadioGroup1.SelectedIndex).Description, Nothing)
             ElseIf DR.Item("idtipopregunta") = 3 Then
                 Respuesta = ComboBox1.Text
             ElseIf DR.Item("idtipopregunta") = 4 Then
