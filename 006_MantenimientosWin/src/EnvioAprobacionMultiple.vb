@@ -127,6 +127,7 @@ Public Class EnvioAprobacionMultiple
             End If
         Next
         Dim nn As Integer
+        TB.Rows.Clear()
         For Each Ctrl As Object In Me.Controls
             nn = nn + 1
             If TypeOf Ctrl Is UC_Buscador_Nuevo Then
@@ -173,7 +174,7 @@ Public Class EnvioAprobacionMultiple
     End Sub
     ''' <summary>
     ''' Builds one approver picker per approval group and the empty result table. A load error is
-    ''' only shown as an alert, so the form stays open with whatever pickers were already added.
+    ''' shown as an alert and leaves only Salir available, so the form can be closed without sending.
     ''' </summary>
     Sub inicio()
         Try
@@ -308,6 +309,8 @@ Public Class EnvioAprobacionMultiple
             TB.AcceptChanges()
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            btnAprobacion.Enabled = False
+            btnSalir.Enabled = True
         End Try
     End Sub
 End Class
