@@ -106,6 +106,8 @@ Public Class EnvioAprobacionMultipleServicios
 
         Dim vautoriza_coleccion As New Collection
 
+        If Not btnAprobacion.Enabled Then Exit Sub
+
         Dim contador As Integer
 
         For Each ctrl As Object In Me.Controls
@@ -415,8 +417,10 @@ Public Class EnvioAprobacionMultipleServicios
             TB.AcceptChanges()
 
         Catch ex As Exception
-            ' Any setup error only raises an alert. The form stays open with whatever pickers were
-            ' already added.
+            ' Any setup error raises an alert and blocks sending. The form stays open with whatever
+            ' pickers were already added, and can only be left through Salir.
+            btnAprobacion.Enabled = False
+            btnSalir.Enabled = True
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.Resources.problema)
 
         End Try
