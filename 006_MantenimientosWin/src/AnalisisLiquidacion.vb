@@ -154,7 +154,7 @@ Public Class AnalisisLiquidacion
                                 ' Only non-default presentations count here. With a factor of 12
                                 ' and a cantidad of 27, cajas is Fix(2.25) = 2 and botellas is 27
                                 ' Mod 12 = 3.
-                                rCJ = rCJ + (Fila("cantidad") / Fila2("factor_alm_multiplica_por"))
+                                rCJ = Fila("cantidad") / Fila2("factor_alm_multiplica_por")
                                 rBT = Fila("cantidad") Mod Fila2("factor_alm_multiplica_por")
                             End If
                         Next

@@ -4,6 +4,7 @@ Public Class EvalucionClientesPuntos
 
     Private fechaIni As Date
     Private fechaFin As Date
+    Private codCliente As Integer
     Private TB As New DataTable
     Private TBPresentaciones As New DataTable
     Dim msg_error As String
@@ -47,6 +48,7 @@ Public Class EvalucionClientesPuntos
         DT = DAO.traerTarejtas
         Dim i As Integer = 0
         For Each Row As DataRow In DT.Rows
+            If i >= Me.PivotGridControl1.FormatConditions.Count Then Exit For
             ' Each row fills one designer-defined format condition, in row order. Only three
             ' conditions exist, so at most three rows can be applied. "color" is read as an ARGB
             ' integer.
@@ -77,6 +79,10 @@ Public Class EvalucionClientesPuntos
     End Sub
 
     Sub Buscar()
+        fechaIni = deFechaInicio.EditValue
+        fechaFin = deFechaFin.EditValue
+        ' When no customer is picked, Val yields 0.
+        codCliente = CInt(Val(cboClientes.Codigo))
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         ' Both triggers stay disabled while the worker runs, because RunWorkerAsync throws if it
         ' is still busy. hilo_fin enables them again.
@@ -89,11 +95,8 @@ Public Class EvalucionClientesPuntos
         Try
             ' This runs on the worker thread. Exceptions go into msg_error instead of propagating,
             ' so hilo_fin can report them.
-            fechaIni = deFechaInicio.EditValue
-            fechaFin = deFechaFin.EditValue
-            ' When no customer is picked, Val yields 0.
             TB = TelviZo.BusinessLogic.Venta_BL.Listar_Analisis_Ventas(fechaIni, _
-                fechaFin, CInt(Val(cboClientes.Codigo)), "")
+                fechaFin, codCliente, "")
         Catch ex As Exception
             msg_error = ex.Message
         End Try
@@ -125,9 +128,9 @@ Public Class EvalucionClientesPuntos
                         'aqui sacamos las cajas
                         For Each Fila2 As DataRow In TBPresentaciones.Rows
                             If Fila2("flag_predeterminado") <> "S" Then
-                                ' cant_cajas sums over every non-default presentation, while
-                                ' cant_botellas keeps only the last one's remainder.
-                                cant_cajas += Filas("cantidad") / Fila2("factor_alm_multiplica_por")
+                                ' cant_cajas and cant_botellas both keep the last non-default
+                                ' presentation's values.
+                                cant_cajas = Filas("cantidad") / Fila2("factor_alm_multiplica_por")
                                 cant_botellas = Filas("cantidad") Mod Fila2("factor_alm_multiplica_por")
                             End If
                         Next
