@@ -15,6 +15,7 @@ Public Class ExportData
 
     Dim sufijo As String = ""
     Dim TIPO As String = ""
+    Dim NUMERO_ENVIO As String = ""
 
     Private mINI As cIniArray = New cIniArray
 
@@ -110,6 +111,7 @@ Public Class ExportData
             ' The type is read here on the UI thread before the worker starts. The value is the
             ' ABREVIATURA column.
             TIPO = CStr(cboTipo.EditValue)
+            NUMERO_ENVIO = TXTvALOR.Text
             BackgroundWorker1.RunWorkerAsync()
 
         End If
@@ -124,7 +126,7 @@ Public Class ExportData
         Dim dt As DataTable = TraerSentencias(TIPO)
 
         Dim numero As Integer = 0
-        Integer.TryParse(TXTvALOR.Text, numero)
+        Integer.TryParse(NUMERO_ENVIO, numero)
         ' The number is padded to two digits, so "7" becomes "07". Text that does not parse leaves
         ' numero at 0, which gives "00".
         Dim correlativo As String = numero.ToString("00")
@@ -144,6 +146,7 @@ Public Class ExportData
         Else
 
             Directory.CreateDirectory(carpeta)
+            Dim huboError As Boolean = False
             Dim opt = New ParallelOptions()
             opt.MaxDegreeOfParallelism = System.Environment.ProcessorCount
             Parallel.ForEach(dt.AsEnumerable(), opt, Sub(fila)
@@ -156,17 +159,23 @@ Public Class ExportData
                                                              archivo = carpeta + tabla + ".txt"
                                                              ' @idSucursal is replaced as text inside the stored
                                                              ' sentence before it is run.
-                                                             ExportarReaderTXT(sql.Replace("@idSucursal", "0"), archivo, ","c)
+                                                             If Not ExportarReaderTXT(sql.Replace("@idSucursal", "0"), archivo, ","c) Then
+                                                                 Throw New Exception("Error exportando tabla: " & tabla)
+                                                             End If
                                                          Catch ex As Exception
                                                              ' This keeps message boxes from parallel workers to
                                                              ' one at a time.
                                                              SyncLock Me
+                                                                 huboError = True
                                                                  MsgBox("Error exportando tabla: " & fila("TABLA").ToString())
                                                              End SyncLock
                                                          End Try
                                                      End Sub)
             ' This runs only after every table file is written, because Parallel.ForEach returns
             ' when all rows are done. CreateFromDirectory throws if the zip already exists.
+            If huboError Then
+                Throw New Exception("No se genero el envio: hubo errores exportando tablas.")
+            End If
             ZipFile.CreateFromDirectory(carpeta, RutaZip)
 
             RegistrarEnvio(Hoy, "torberio_faro_" + Hoy + "_" + sufijo + "_" + correlativo + ".zip")
@@ -232,7 +241,11 @@ Public Class ExportData
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         ' This runs on the UI thread, including when ProcesarData stops early.
-        MsgBox("PROCESO TERMINADO")
+        If e.Error IsNot Nothing Then
+            MsgBox("ERROR EN EL PROCESO: " & e.Error.Message)
+        Else
+            MsgBox("PROCESO TERMINADO")
+        End If
         btnProcesarData.Enabled = True
 
     End Sub
