@@ -54,7 +54,7 @@ Public Class FactorImportacionProveedor
             msg_confirmacion.Mensaje = "¿Esta seguro de anular el Proveedor " & gvPrincipal.GetFocusedRowCellValue("persona") & "?"
             msg_confirmacion.ShowDialog()
             If msg_confirmacion.Respuesta Then
-                If BL.anular(gvPrincipal.GetFocusedRowCellValue("idpuerto"), gvPrincipal.GetFocusedRowCellValue("idauditoria")) Then
+                If BL.anular(gvPrincipal.GetFocusedRowCellValue("idfactor_importacion_proveedor"), gvPrincipal.GetFocusedRowCellValue("idauditoria")) Then
                     AlertControl1.Show(Me, "Éxito", "Se anulo el registro.", "", My.Resources.Resources.accept)
                     actualizar()
                 Else

@@ -64,4 +64,24 @@ Public Class PantallasImportacionesTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Factor_de_importacion_anulado_es_el_de_la_fila_elegida()
+        ' A factor of the demo supplier on the port CALLAO (idpuerto 1), with an id of its own: Anular voids that factor.
+        Dim id = CInt(Now.Ticks Mod 1000000) + 970000000
+        Ejecutar("INSERT INTO factor_importacion_proveedor (idfactor_importacion_proveedor, idpersona, idtipo_embarque, idpuerto, codigo_estado) VALUES (@id, 2, 2, 1, '01')", "@id", id)
+        Try
+            Using pantalla As New FactorImportacionProveedor
+                pantalla.Show()
+                Dim vista = Ctl(pantalla, "gvPrincipal")
+                Esperar(Function() Enumerable.Range(0, vista.RowCount).Any(Function(i) CInt(vista.GetRowCellValue(i, "idfactor_importacion_proveedor")) = id))
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idfactor_importacion_proveedor")) = id)
+                Confirmando(AddressOf pantalla.anular)
+                Terminado(Ctl(pantalla, "hiloDatos"))
+            End Using
+            Assert.Equal("05", CStr(Ejecutar("SELECT codigo_estado FROM factor_importacion_proveedor WHERE idfactor_importacion_proveedor = @id", "@id", id)))
+        Finally
+            Ejecutar("DELETE FROM factor_importacion_proveedor WHERE idfactor_importacion_proveedor = @id", "@id", id)
+        End Try
+    End Sub
+
 End Class
