@@ -100,7 +100,7 @@ Public Class FactorImportacionProveedorEdit
                     txtFactorEstandar.Enabled = False
                 Else
                     cbPuerto.EditValue = BE.idpuerto
-                    cbPuerto.Enabled = False
+                    cbPuerto.Enabled = True
 
                     chkChico.Enabled = False
                     chkChico.EditValue = "N"
