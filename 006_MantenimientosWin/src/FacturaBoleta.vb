@@ -84,7 +84,7 @@ Public Class FacturaBoleta
         '08/10/2018 Validar si es factura o boleta electronica para ocultar los botones d etickett factura y ticket boletas
 
         If System.Configuration.ConfigurationManager.AppSettings("doc_ticket_factura") <> "" Then
-            btnTIcketBoleta.Enabled = True
+            btnTicketFactura.Enabled = True
         Else
             btnTicketFactura.Enabled = False
         End If

@@ -123,7 +123,7 @@ Public Class FacturaBoletaDocManual
         ' In Visual Basic a missing setting (Nothing) compares equal to "", so an absent key is
         ' handled the same as an empty one.
         If ConfigurationManager.AppSettings("doc_ticket_factura") <> "" Then
-            btnTicketBoleta.Enabled = True
+            btnTicketFactura.Enabled = True
         Else
             btnTicketFactura.Enabled = False
         End If
