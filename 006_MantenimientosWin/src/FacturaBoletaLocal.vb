@@ -136,6 +136,7 @@ Partial Public Class FacturaBoletaLocal
     ''' RunWorkerAsync throws InvalidOperationException if the worker is still busy.
     ''' </summary>
     Sub Buscar()
+        If BackgroundWorker1.IsBusy Then Exit Sub
         fechaIni = CDate(deFechaInicio.EditValue)
         fechaFin = CDate(deFechaFin.EditValue)
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
