@@ -167,8 +167,13 @@ Public Class FacturaBoletaNotaCreditoLocal
 
                 TBSeries2 = Documento_Serie_BL.Lista_CB(Codigo_Documento, "a.idsucursal='" & ConfigurationManager.AppSettings("idsucursal") & "'", 0)
 
-                ' The table has no primary key, so Merge appends rows. A series present in both
-                ' lists appears twice.
+                ' The table has no primary key, so Merge appends rows. Branch rows whose series is
+                ' already listed are removed first.
+                For Each row In TBSeries.Rows
+                    For Each fila As DataRow In TBSeries2.Select("numero_serie = " & row("numero_serie").ToString())
+                        TBSeries2.Rows.Remove(fila)
+                    Next
+                Next
                 TBSeries.Merge(TBSeries2)
             Else
                 TBSeries = Documento_Serie_BL.Lista_CB(_Codigo_Documento, "a.idsucursal='" & ConfigurationManager.AppSettings("idsucursal") & "'", 0)
@@ -226,9 +231,10 @@ Public Class FacturaBoletaNotaCreditoLocal
                 Exit Sub
             End If
 
-            If _Codigo_Documento = "003" Or _Codigo_Documento = "069" Then
+            If BE.Codigo_Documento = "003" Or BE.Codigo_Documento = "069" Then
 
-                ' The balance is not made absolute here, so a negative Saldo is rejected as well.
+                ' The balance may be stored negative, so it is made absolute before the check.
+                BE.Saldo = Math.Abs(BE.Saldo)
                 If BE.Saldo <= 0 Then
                     AlertControl1.Show(Me, "Error", "El Documento no tiene saldo por cobrar", "error", My.Resources.problema)
                     txtNumero_TouchPanel.Focus()
@@ -283,7 +289,7 @@ Public Class FacturaBoletaNotaCreditoLocal
             ' A zero Idtransaccion is how this branch detects that no document was found.
             If BE.Idtransaccion = 0 Then
                 AlertControl1.Show(Me, "Error", "El Nº de Documento no existe o no es por Cambio de Prenda", "error", My.Resources.problema)
-                txtNumero_TouchPanel.Focus()
+                txtNumero.Focus()
                 Exit Sub
             End If
 
