@@ -99,6 +99,7 @@ Public Class FacturaBoletaNotaCreditoRemoto
     Private Sub btnBuscar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnBuscar.ItemClick
         ' Only "003" opens the credit-note search. Every other code opens the invoice/receipt
         ' search.
+        Validar_SedeCentral()
         If Codigo_Documento = "003" Then
             Buscar_NC()
         Else
@@ -201,6 +202,7 @@ Public Class FacturaBoletaNotaCreditoRemoto
             ' T_NC is an empty table for codes not listed above, so the merge then adds no rows.
             TB_Serie.Merge(T_NC)
             cbSerie.Properties.DataSource = TB_Serie
+            cbSerie.ItemIndex = 0
         End If
 
         ' Both editors share one location, and only one is shown. Aceptar reads the same flag to
@@ -254,6 +256,7 @@ Public Class FacturaBoletaNotaCreditoRemoto
                 Return
             End If
 
+            Dim Codigo_Original As String = _Codigo_Documento
             Try
                 ' An unset flag is handled as "N". Any code not named in a branch, ticket codes
                 ' included, falls to the last pair of that branch.
@@ -289,10 +292,12 @@ Public Class FacturaBoletaNotaCreditoRemoto
                 ' code of the document that was found, not the list.
                 _Codigo_Documento = BE.Codigo_Documento
             Catch ex As Exception
+                _Codigo_Documento = Codigo_Original
                 AlertControl1.Show(Me, "Error", "Se perdio la conexion con la Sede Central, vuelva a intentarlo", "error", My.Resources.problema)
                 Return
             End Try
             If BE.Numero_Documento = 0 Then
+                _Codigo_Documento = Codigo_Original
                 AlertControl1.Show(Me, "Error", "El Nº de Documento no existe o no es por Cambio de Prenda", "error", My.Resources.problema)
                 txtNumero.Focus()
                 Return
