@@ -102,6 +102,7 @@ Partial Public Class FacturaBoletaLocal
         Aceptar()
     End Sub
     Private Sub GridControl1_DoubleClick1(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridControl1.DoubleClick
+        If Not btnAceptar.Enabled Then Exit Sub
         Aceptar()
     End Sub
     Private Sub GridView2_SelectionChanged1(ByVal sender As Object, ByVal e As DevExpress.Data.SelectionChangedEventArgs) Handles GridView2.SelectionChanged

@@ -47,6 +47,7 @@ Partial Public Class FacturaBoletaRemoto
     End Sub
 
     Private Sub GridControl1_DoubleClick(sender As Object, e As System.EventArgs) Handles GridControl1.DoubleClick
+        If Not btnAceptar.Enabled Then Exit Sub
         Aceptar()
     End Sub
 
@@ -89,6 +90,11 @@ Partial Public Class FacturaBoletaRemoto
     End Sub
 
     Sub Buscar()
+        If BackgroundWorker1.IsBusy Or BackgroundWorker2.IsBusy Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", "error", Global.Mantenimientos.Win.My.Resources.Resources.problema)
+            Exit Sub
+        End If
+
         ' The dates are copied on the UI thread because DoWork must not read the editors.
         fechaIni = deFechaInicio.EditValue
         fechaFin = deFechaFin.EditValue
