@@ -156,12 +156,12 @@ Partial Public Class FacturarGuias
     End Sub
 
     Sub verDetalle()
-        btnNuevo.Enabled = False
-        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         ' Nothing is loaded unless the focused row has an idkardex.
         If gvPrincipal.GetFocusedRowCellValue("idkardex") = Nothing Then
             Exit Sub
         End If
+        btnNuevo.Enabled = False
+        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         cbMoneda.EditValue = gvPrincipal.GetFocusedRowCellValue("codigo_moneda")
         busAlmacen.EditValue = gvPrincipal.GetFocusedRowCellValue("idalmacen")
         busCliente.Codigo = gvPrincipal.GetFocusedRowCellValue("idpersona")

@@ -265,11 +265,11 @@ Partial Public Class FacturarGuiasMasiva
         verDetalleInicio()
     End Sub
     Sub verDetalle()
-        btnNuevo.Enabled = False
-        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         If gvPrincipal.GetFocusedRowCellValue("idkardex") = Nothing Then
             Exit Sub
         End If
+        btnNuevo.Enabled = False
+        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         cbMoneda.EditValue = gvPrincipal.GetFocusedRowCellValue("codigo_moneda")
         busAlmacen.EditValue = gvPrincipal.GetFocusedRowCellValue("idalmacen")
         busCliente.Codigo = gvPrincipal.GetFocusedRowCellValue("idpersona")
