@@ -608,9 +608,9 @@ Partial Class FacturarGuiasMasiva
         Me.colAcuentaDolares.Caption = "Acuenta"
         Me.colAcuentaDolares.DisplayFormat.FormatString = "n"
         Me.colAcuentaDolares.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.colAcuentaDolares.FieldName = "importe_saldo_dolares"
+        Me.colAcuentaDolares.FieldName = "importe_acuenta_dolares"
         Me.colAcuentaDolares.Name = "colAcuentaDolares"
         Me.colAcuentaDolares.OptionsColumn.AllowEdit = False
-        Me.colAcuentaDolares.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "importe_saldo_dolares", "{0: #,#.00}")})
+        Me.colAcuentaDolares.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "importe_acuenta_dolares", "{0: #,#.00}")})
     End Sub
 End Class
