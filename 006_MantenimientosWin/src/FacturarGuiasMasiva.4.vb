@@ -128,6 +128,7 @@ Partial Public Class FacturarGuiasMasiva
                 ndiastotales = nCuotas
 
                 Dim row2 As DataRow
+                TB_Cuota.Rows.Clear()
                 For i = 0 To nCuotas - 1
 
                     row2 = TB_Cuota.NewRow

@@ -89,6 +89,11 @@ Public Class PantallasKTests
                 Ctl(pantalla, "busDocumento").Codigo = "001"
                 Ctl(pantalla, "deFechaVencimiento").EditValue = Now
                 Confirmando(Sub() pantalla.GetType().GetMethod("blbFacturarLetras_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pantalla, {Nothing, Nothing}))
+                ' Two instalments, then three: the schedule holds three, numbered 1 to 3.
+                pantalla.Actualizar_Labels_cuotas(2, 30, 0)
+                pantalla.Actualizar_Labels_cuotas(3, 30, 0)
+                Dim cuotas = DirectCast(pantalla.GetType().GetField("TB_Cuota", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable)
+                Assert.Equal({1, 2, 3}, cuotas.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("cuota"))).ToArray())
             End Using
             Dim idt = Ejecutar("SELECT idtransaccion FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001'", "@a", antes)
             Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001'", "@a", antes)))
