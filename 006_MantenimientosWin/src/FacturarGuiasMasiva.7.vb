@@ -109,6 +109,7 @@ Partial Public Class FacturarGuiasMasiva
                     Exit Sub
                 End If
             End If
+            Msg.Dispose()
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try

@@ -107,6 +107,7 @@ Partial Public Class FacturarGuiasMasiva
                     End If
                 End If
             End If
+            MMensajes.Dispose()
 
         Catch ex As Exception
             If _Id_Registro > 0 Then
