@@ -132,11 +132,14 @@ Partial Public Class FacturarGuiasMasiva
                     Dim rpt As New Reportes.Win.RptDocumentoVenta
                     ' LoadLayout reads from a file, so the template text stored in the series row
                     ' is first written to a temporary path.
-                    Dim pathpos As String = My.Computer.FileSystem.GetTempFileName() + "_repx"
+                    Dim pathtmp As String = My.Computer.FileSystem.GetTempFileName()
+                    Dim pathpos As String = pathtmp + "_repx"
 
                     System.IO.File.WriteAllText(pathpos, TB_Serie.Rows(cbSerie.ItemIndex)("archivo"))
 
                     rpt.LoadLayout(pathpos)
+                    System.IO.File.Delete(pathpos)
+                    System.IO.File.Delete(pathtmp)
 
                     ' This points the layout's own connection at the application database.
                     rpt.SqlConnection1.ConnectionString = General.Conexion
@@ -182,7 +185,8 @@ Partial Public Class FacturarGuiasMasiva
             Next
             ds.Tables(0).AcceptChanges()
 
-            Dim pathpos As String = My.Computer.FileSystem.GetTempFileName() + "_repx"
+            Dim pathtmp As String = My.Computer.FileSystem.GetTempFileName()
+            Dim pathpos As String = pathtmp + "_repx"
 
             Dim tbPlantilla As DataTable = Plantilla_BL.Lista_CB(7, "N")
             Dim archivo As String = ""
@@ -191,6 +195,8 @@ Partial Public Class FacturarGuiasMasiva
                 archivo = tbPlantilla.Rows(0)("archivo").ToString
             Else
                 AlertControl1.Show(Me, "Error", "Debe crear una plantilla para LxC", "", My.Resources.problema)
+                System.IO.File.Delete(pathtmp)
+                Return
             End If
 
 
@@ -201,6 +207,8 @@ Partial Public Class FacturarGuiasMasiva
             System.IO.File.WriteAllText(pathpos, archivo)
 
             rpt.LoadLayout(pathpos)
+            System.IO.File.Delete(pathpos)
+            System.IO.File.Delete(pathtmp)
 
             rpt.Parameters("girador").Value = ""
 

@@ -208,10 +208,9 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                             If TB_Plantilla.Rows.Count > 0 Then
                                 Plantilla = TB_Plantilla.Rows(0).Item("archivo").ToString()
                             Else
-                                ' The alert does not stop the method. The empty template text is
-                                ' still written and loaded, and any failure from that ends in the
-                                ' generic alert below.
+                                ' Without a template there is nothing to print.
                                 AlertControl1.Show(Me, "Error", "Debe crear una plantilla para LxC", "", My.Resources.problema)
+                                Exit Sub
                             End If
 
                             Dim Rpt As New Reportes.Win.Rpt_Letra_x_Cobrar
@@ -347,7 +346,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
             End If
 
         Catch ex As Exception
-            ' Every failure in this method, including a missing client row or template, lands
+            ' Every failure in this method, including a missing client row, lands
             ' here. The exception message is shown as the alert detail.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
