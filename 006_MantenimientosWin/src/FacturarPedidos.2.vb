@@ -194,9 +194,10 @@ Partial Public Class FacturarPedidos
         If Util.confirmacion("Pregunta", "¿Esta seguro de Generar los documentos?") Then
 
             ProgressPanel.Visible = True
-            btnNuevo.Enabled = True
-            Grabar_Venta()
             btnNuevo.Enabled = False
+            Grabar_Venta()
+            ' After a save the detail reload (verDetalle) keeps the button off until it ends.
+            btnNuevo.Enabled = Not BackgroundWorker1.IsBusy
             ProgressPanel.Visible = False
 
 
