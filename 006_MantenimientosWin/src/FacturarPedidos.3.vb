@@ -49,7 +49,7 @@ Partial Public Class FacturarPedidos
                     importe = 0
                     descuento = 0
                     importe = row("atender_ahora") * row("precio_publico")
-                    descuento = importe * (row("porcentaje_descuento") / 100)
+                    descuento = importe * (IIf(IsDBNull(row("porcentaje_descuento")) = True, 0, row("porcentaje_descuento")) / 100)
                     row("descuento") = descuento
                     importe = importe - descuento
                     row("importe") = importe
@@ -265,7 +265,7 @@ Partial Public Class FacturarPedidos
                     If t.Flag_Inafecto = "S" Then
                         t.Importe_SubTotal = Format(row("importe"), "n")
                         t.Importe_Impuesto = 0
-                        t.Importe_Total = Format(row("importe") + impuest, "n")
+                        t.Importe_Total = Format(row("importe"), "n")
 
                     ElseIf chIncluyeIGV.EditValue = "N" Then
                         If idpTipoPedido = 7 Then
