@@ -299,8 +299,13 @@ Partial Public Class FacturarPedidos
                     Dim importeSubtotalDoc As Decimal = 0
                     Dim importeImpuestoDoc As Decimal = 0
                     Dim importeTotalDoc As Decimal = 0
+                    Dim importeInafectoDoc As Decimal = 0
                     For Each rowDet In BE.Detalles
-                        importeSubtotalDoc += rowDet.Importe_SubTotal
+                        If rowDet.Flag_Inafecto = "S" Then
+                            importeInafectoDoc += rowDet.Importe_SubTotal
+                        Else
+                            importeSubtotalDoc += rowDet.Importe_SubTotal
+                        End If
                         importeImpuestoDoc += rowDet.Importe_Impuesto
                         importeTotalDoc += rowDet.Importe_Total
                     Next
@@ -308,21 +313,21 @@ Partial Public Class FacturarPedidos
                     If idpTipoPedido = 7 Then
                         If chIncluyeIGV.EditValue = "N" Then
                             BE.Importe_Total = Format(importeTotalDoc - descuento_importe, "n")
-                            BE.Importe_SubTotal = Format((BE.Importe_Total) / (1 + IGV / 100), "n")
-                            BE.Importe_Inafecto = 0
+                            BE.Importe_SubTotal = Format((BE.Importe_Total - importeInafectoDoc) / (1 + IGV / 100), "n")
+                            BE.Importe_Inafecto = Format(importeInafectoDoc, "n")
                             BE.Importe_IGV = Format((BE.Importe_SubTotal * IGV) / 100, "n")
 
                         Else
                             BE.Importe_Total = Format(importeTotalDoc, "n")
                             BE.Importe_SubTotal = Format(importeSubtotalDoc, "n")
-                            BE.Importe_Inafecto = 0
+                            BE.Importe_Inafecto = Format(importeInafectoDoc, "n")
                             BE.Importe_IGV = Format(importeImpuestoDoc, "n")
 
                         End If
                     Else
                         BE.Importe_Total = Format(importeTotalDoc, "n")
                         BE.Importe_SubTotal = Format(importeSubtotalDoc, "n")
-                        BE.Importe_Inafecto = 0
+                        BE.Importe_Inafecto = Format(importeInafectoDoc, "n")
                         BE.Importe_IGV = Format(importeImpuestoDoc, "n")
 
                     End If

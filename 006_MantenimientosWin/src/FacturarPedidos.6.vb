@@ -241,7 +241,7 @@ Partial Public Class FacturarPedidos
                 If Detalle.Flag_Inafecto = "S" Then
                     Detalle.Importe_SubTotal = Format(fila("importe"), "n")
                     Detalle.Importe_Impuesto = 0
-                    Detalle.Importe_Total = Format(fila("importe") + importe_impuesto, "n")
+                    Detalle.Importe_Total = Format(fila("importe"), "n")
 
                 Else
                     ' With "N" the line importe is treated as tax-inclusive and split, e.g. 118
@@ -279,9 +279,14 @@ Partial Public Class FacturarPedidos
                 Dim importe_subtotal As Decimal = 0
                 Dim importe_impuesto As Decimal = 0
                 Dim importe_total As Decimal = 0
+                Dim importe_inafecto As Decimal = 0
                 ' Header totals are the sums of the rounded detail amounts built above.
                 For Each BED In BE.Detalles
-                    importe_subtotal = importe_subtotal + BED.Importe_SubTotal
+                    If BED.Flag_Inafecto = "S" Then
+                        importe_inafecto = importe_inafecto + BED.Importe_SubTotal
+                    Else
+                        importe_subtotal = importe_subtotal + BED.Importe_SubTotal
+                    End If
                     importe_impuesto = importe_impuesto + BED.Importe_Impuesto
                     importe_total = importe_total + BED.Importe_Total
                 Next
@@ -293,19 +298,19 @@ Partial Public Class FacturarPedidos
                     ' discount comes here, as in 66 (a web order given one in PedidosEdit).
                     If chIncluyeIGV.EditValue = "N" Then
                         BE.Importe_Total = Format(importe_total - descuento_importe, "n")
-                        BE.Importe_SubTotal = Format(BE.Importe_Total / (1 + (IGV / 100)), "n")
-                        BE.Importe_Inafecto = 0
+                        BE.Importe_SubTotal = Format((BE.Importe_Total - importe_inafecto) / (1 + (IGV / 100)), "n")
+                        BE.Importe_Inafecto = Format(importe_inafecto, "n")
                         BE.Importe_IGV = Format((BE.Importe_SubTotal * IGV) / 100, "n")
                     Else
                         BE.Importe_Total = Format(importe_total, "n")
                         BE.Importe_SubTotal = Format(importe_subtotal, "n")
-                        BE.Importe_Inafecto = 0
+                        BE.Importe_Inafecto = Format(importe_inafecto, "n")
                         BE.Importe_IGV = Format(importe_impuesto, "n")
                     End If
                 Else
                     BE.Importe_Total = Format(importe_total, "n")
                     BE.Importe_SubTotal = Format(importe_subtotal, "n")
-                    BE.Importe_Inafecto = 0
+                    BE.Importe_Inafecto = Format(importe_inafecto, "n")
                     BE.Importe_IGV = Format(importe_impuesto, "n")
                 End If
             End If

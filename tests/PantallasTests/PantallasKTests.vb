@@ -171,6 +171,47 @@ Public Class PantallasKTests
     End Sub
 
     <Fact>
+    Public Sub FacturarPedidosFacturaLaLineaInafectaSinIGV()
+        ' A web order (prices with IGV) with an exempt line of 10.00: the invoice keeps it apart, with no IGV, and comes to the order's 69.00.
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 15, .IDALMACEN = 91, .IDECOMMERCE = 1, .IDORDER = CInt(Now.Ticks Mod 100000000), .IDPEDIDO_TIPO = 2, .CODIGO_MONEDA = "01", .IMPORTE_TOTAL = 69,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 1, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 59},
+                                                           New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100002", .CANTIDAD = 1, .PRECIO_PUBLICO = 10, .FLAG_INAFECTO = "S", .IMPORTE_TOTAL = 10}})}
+        Dim BL As New Pedidos_BL
+        BL.nuevo(BE)
+        BL.envioAprobacion(BE.IDPEDIDO, "ADMIN")
+        BL.aprobarPedido(BE.IDPEDIDO, 0)
+        Dim idt As Object = Nothing
+        Try
+            Using pantalla As New FacturarPedidos
+                pantalla.Show()
+                Ctl(pantalla, "cbAlmacen").EditValue = "91"
+                Dim tb = BL.TRAERPEDIDOS_Online(Today, Today, " a.codigo_estado in ('25','37') and a.idpedido = " & BE.IDPEDIDO)
+                pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+                Ctl(pantalla, "gcPrincipal").DataSource = tb
+                pantalla.verDetalle()
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                Ctl(pantalla, "busDocumento").Codigo = "001"
+                Ctl(pantalla, "cboMotivo").EditValue = "01"
+                Ctl(pantalla, "rgDocumentoAlmacen").EditValue = "005"
+                Ctl(pantalla, "cbFormaPago").EditValue = "001"
+                pantalla.Grabar_Venta()
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+                Assert.Equal("50.00 9.00 10.00 69.00", CStr(Ejecutar("SELECT importe_subtotal || ' ' || importe_impuesto || ' ' || importe_inafecto || ' ' || importe_total FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt)))
+            End Using
+        Finally
+            If idt IsNot Nothing Then
+                Ejecutar("DELETE FROM detalle_kardex WHERE idkardex IN (SELECT idkardex FROM kardex WHERE idtransaccion = @t)", "@t", idt)
+                Ejecutar("DELETE FROM kardex WHERE idtransaccion = @t", "@t", idt)
+                Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion = @t", "@t", idt)
+                Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @t", "@t", idt)
+            End If
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MotivoNuevoDeLaBoletaFacturaElPedidoWebSinRuc()
         ' A reason added on the documents screen (no code of its own, the other checks left unticked) for the receipt of a web order without RUC.
         Dim nombre = "WEB " & Now.Ticks Mod 100000000
