@@ -255,7 +255,7 @@ Partial Public Class FacturarPedidosLinio
                     If BED.Flag_Inafecto = "S" Then
                         BED.Importe_SubTotal = Format(row("importe"), "n")
                         BED.Importe_Impuesto = 0.0
-                        BED.Importe_Total = Format(row("importe") + impuestodetalle, "n")
+                        BED.Importe_Total = Format(row("importe"), "n")
                     Else
                         ' Here the line amount is taken as tax-inclusive: 118.00 at IGV 18 splits
                         ' into 100.00 and 18.00.
@@ -291,8 +291,13 @@ Partial Public Class FacturarPedidosLinio
                     Dim subTotalProcesoAcumulacion As Decimal = 0.0D
                     Dim IGVProcesoAcumulacion As Decimal = 0.0D
                     Dim totalProcesoAcumulacion As Decimal = 0.0D
+                    Dim inafectoProcesoAcumulacion As Decimal = 0.0D
                     For Each totales In BE.Detalles
-                        subTotalProcesoAcumulacion += totales.Importe_SubTotal
+                        If totales.Flag_Inafecto = "S" Then
+                            inafectoProcesoAcumulacion += totales.Importe_SubTotal
+                        Else
+                            subTotalProcesoAcumulacion += totales.Importe_SubTotal
+                        End If
                         IGVProcesoAcumulacion += totales.Importe_Impuesto
                         totalProcesoAcumulacion += totales.Importe_Total
                     Next
@@ -304,19 +309,19 @@ Partial Public Class FacturarPedidosLinio
                     If idpedido_tipo = 7 Then
                         If chIncluyeIGV.EditValue = "N" Then
                             BE.Importe_Total = Format((totalProcesoAcumulacion - Me.descuento_importe), "n")
-                            BE.Importe_SubTotal = Format((BE.Importe_Total / (1 + (IGV / 100))), "n")
-                            BE.Importe_Inafecto = 0
+                            BE.Importe_SubTotal = Format(((BE.Importe_Total - inafectoProcesoAcumulacion) / (1 + (IGV / 100))), "n")
+                            BE.Importe_Inafecto = Format(inafectoProcesoAcumulacion, "n")
                             BE.Importe_IGV = Format(((BE.Importe_SubTotal * IGV) / 100), "n")
                         Else
                             BE.Importe_Total = Format(totalProcesoAcumulacion, "n")
                             BE.Importe_SubTotal = Format(subTotalProcesoAcumulacion, "n")
-                            BE.Importe_Inafecto = 0
+                            BE.Importe_Inafecto = Format(inafectoProcesoAcumulacion, "n")
                             BE.Importe_IGV = Format(IGVProcesoAcumulacion, "n")
                         End If
                     Else
                         BE.Importe_Total = Format(totalProcesoAcumulacion, "n")
                         BE.Importe_SubTotal = Format(subTotalProcesoAcumulacion, "n")
-                        BE.Importe_Inafecto = 0
+                        BE.Importe_Inafecto = Format(inafectoProcesoAcumulacion, "n")
                         BE.Importe_IGV = Format(IGVProcesoAcumulacion, "n")
                     End If
 
