@@ -115,7 +115,7 @@ Partial Public Class FacturarPedidosLinio
             ' 118, 118 / 1.18 = 100, so impuesto = 18.
             impuesto = subtotal - (subtotal / ((100 + IGV) / 100))
 
-            total = subtotal + impuesto
+            total = subtotal
 
             BE.IdTransaccion = 0
             BE.IdSucursal = gvPrincipal.GetFocusedRowCellValue("idsucursal")
@@ -283,7 +283,7 @@ Partial Public Class FacturarPedidosLinio
                 If detalle.Flag_Inafecto = "S" Then
                     detalle.Importe_SubTotal = Format(drdet("importe"), "n")
                     detalle.Importe_Impuesto = 0
-                    detalle.Importe_Total = Format(drdet("importe") + impuestoT, "n")
+                    detalle.Importe_Total = Format(drdet("importe"), "n")
                 Else
                     ' With price not marked as including IGV, importe is treated as gross: 118
                     ' splits into subtotal 100 and tax 18. POS lines derive the subtotal from the
@@ -324,12 +324,17 @@ Partial Public Class FacturarPedidosLinio
                 Dim Importe_Total_d As Decimal = 0
                 Dim Importe_Impuesto_d As Decimal = 0
                 Dim Importe_SubTotal_d As Decimal = 0
+                Dim Importe_Inafecto_d As Decimal = 0
 
 
                 ' Header amounts are sums of the rounded detail amounts, not the subtotal,
                 ' impuesto and total computed above.
                 For Each det In BE.Detalles
-                    Importe_SubTotal_d += det.Importe_SubTotal
+                    If det.Flag_Inafecto = "S" Then
+                        Importe_Inafecto_d += det.Importe_SubTotal
+                    Else
+                        Importe_SubTotal_d += det.Importe_SubTotal
+                    End If
                     Importe_Impuesto_d += det.Importe_Impuesto
                     Importe_Total_d += det.Importe_Total
                 Next
@@ -341,19 +346,19 @@ Partial Public Class FacturarPedidosLinio
                     ' only through Importe_Descuento.
                     If chIncluyeIGV.EditValue = "N" Then
                         BE.Importe_Total = Format(Importe_Total_d - descuento_importe, "n")
-                        BE.Importe_SubTotal = Format(BE.Importe_Total / (1 + (IGV / 100)), "n")
-                        BE.Importe_Inafecto = 0
+                        BE.Importe_SubTotal = Format((BE.Importe_Total - Importe_Inafecto_d) / (1 + (IGV / 100)), "n")
+                        BE.Importe_Inafecto = Format(Importe_Inafecto_d, "n")
                         BE.Importe_IGV = Format((BE.Importe_SubTotal * IGV / 100), "n")
                     Else
                         BE.Importe_Total = Format(Importe_Total_d, "n")
                         BE.Importe_SubTotal = Format(Importe_SubTotal_d, "n")
-                        BE.Importe_Inafecto = 0
+                        BE.Importe_Inafecto = Format(Importe_Inafecto_d, "n")
                         BE.Importe_IGV = Format(Importe_Impuesto_d, "n")
                     End If
                 Else
                     BE.Importe_Total = Format(Importe_Total_d, "n")
                     BE.Importe_SubTotal = Format(Importe_SubTotal_d, "n")
-                    BE.Importe_Inafecto = 0
+                    BE.Importe_Inafecto = Format(Importe_Inafecto_d, "n")
                     BE.Importe_IGV = Format(Importe_Impuesto_d, "n")
                 End If
 
