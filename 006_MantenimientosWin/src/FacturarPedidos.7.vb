@@ -242,7 +242,7 @@ Partial Public Class FacturarPedidos
         End If
 
         ' Motive "01" also requires the warehouse document number.
-        If (cboMotivo.EditValue = "01" And (txtNumeroDocumentoAlmacen.EditValue.ToString = Nothing Or txtNumeroDocumentoAlmacen.EditValue.ToString = "")) Then
+        If (cboMotivo.EditValue = "01" AndAlso (txtNumeroDocumentoAlmacen.EditValue Is Nothing OrElse txtNumeroDocumentoAlmacen.EditValue.ToString = "")) Then
             AlertControl1.Show(Me, "Denegado", "Debe indicar Nro Serie.", "", My.Resources.problema)
             txtNumeroDocumentoAlmacen.Focus()
             Return False
@@ -307,12 +307,13 @@ Partial Public Class FacturarPedidos
             txtImporteDescuento.EditValue = P_DSCTO
             txtImporteNeto.EditValue = P_NETO / (1 + (IGV / 100))
             txtImporteImpuesto.EditValue = txtImporteNeto.EditValue * (IGV / 100)
-            txtImporteTotal.EditValue = P_NETO
+            txtImporteNeto.EditValue = txtImporteNeto.EditValue + P_INAFECTO
+            txtImporteTotal.EditValue = P_NETO + P_INAFECTO
         Else
             txtImporteDescuento.EditValue = P_DSCTO
-            txtImporteNeto.EditValue = P_NETO
+            txtImporteNeto.EditValue = P_NETO + P_INAFECTO
             txtImporteImpuesto.EditValue = P_IGV
-            txtImporteTotal.EditValue = P_TOTAL
+            txtImporteTotal.EditValue = P_TOTAL + P_INAFECTO
         End If
 
         ' PERCEPCION

@@ -312,7 +312,7 @@ Partial Public Class FacturarPedidosLinio
         End If
 
         ' Motive "01" also requires a warehouse document number.
-        If cboMotivo.EditValue = "01" And (txtNumeroDocumentoAlmacen.EditValue.ToString = Nothing Or txtNumeroDocumentoAlmacen.EditValue.ToString = "") Then
+        If cboMotivo.EditValue = "01" AndAlso (txtNumeroDocumentoAlmacen.EditValue Is Nothing OrElse txtNumeroDocumentoAlmacen.EditValue.ToString = "") Then
             AlertControl1.Show(Me, "Denegado", "Debe indicar Nro Serie.", "", My.Resources.problema)
             txtNumeroDocumentoAlmacen.Focus()
             Return False
@@ -380,13 +380,14 @@ Partial Public Class FacturarPedidosLinio
             txtImporteDescuento.EditValue = descuento_total
             txtImporteNeto.EditValue = base_total / (1 + (IGV / 100))
             txtImporteImpuesto.EditValue = txtImporteNeto.EditValue * (IGV / 100)
-            txtImporteTotal.EditValue = base_total
+            txtImporteNeto.EditValue = txtImporteNeto.EditValue + base_inafecto
+            txtImporteTotal.EditValue = base_total + base_inafecto
         Else
 
             txtImporteDescuento.EditValue = descuento_total
-            txtImporteNeto.EditValue = base_total
+            txtImporteNeto.EditValue = base_total + base_inafecto
             txtImporteImpuesto.EditValue = igv_total
-            txtImporteTotal.EditValue = impuesto_total
+            txtImporteTotal.EditValue = impuesto_total + base_inafecto
 
         End If
 

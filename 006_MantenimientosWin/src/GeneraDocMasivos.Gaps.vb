@@ -564,7 +564,7 @@ Partial Public Class GeneraDocMasivos
         End If
 
         ' Motive "01" also requires the warehouse document number.
-        If (cboMotivo.EditValue = "01" And (txtNumeroDocumentoAlmacen.EditValue.ToString = Nothing Or txtNumeroDocumentoAlmacen.EditValue.ToString = "")) Then
+        If (cboMotivo.EditValue = "01" AndAlso (txtNumeroDocumentoAlmacen.EditValue Is Nothing OrElse txtNumeroDocumentoAlmacen.EditValue.ToString = "")) Then
             AlertControl1.Show(Me, "Denegado", "Debe indicar Nro Serie.", "", My.Resources.problema)
             txtNumeroDocumentoAlmacen.Focus()
             Return False
@@ -663,12 +663,13 @@ Partial Public Class GeneraDocMasivos
             txtImporteDescuento.EditValue = P_DSCTO
             txtImporteNeto.EditValue = P_NETO / (1 + (IGV / 100))
             txtImporteImpuesto.EditValue = txtImporteNeto.EditValue * (IGV / 100)
-            txtImporteTotal.EditValue = P_NETO
+            txtImporteNeto.EditValue = txtImporteNeto.EditValue + P_INAFECTO
+            txtImporteTotal.EditValue = P_NETO + P_INAFECTO
         Else
             txtImporteDescuento.EditValue = P_DSCTO
-            txtImporteNeto.EditValue = P_NETO
+            txtImporteNeto.EditValue = P_NETO + P_INAFECTO
             txtImporteImpuesto.EditValue = P_IGV
-            txtImporteTotal.EditValue = P_TOTAL
+            txtImporteTotal.EditValue = P_TOTAL + P_INAFECTO
         End If
 
         ' PERCEPCION
