@@ -34,7 +34,7 @@ Public Class Firmas
             ' column.
             colImagen.Width = 100
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 
@@ -93,6 +93,7 @@ Public Class Firmas
             Dim fr As New FirmasEdit
             fr.Idfirma = CInt(gvFirmas.GetFocusedRowCellValue("idfirma"))
             fr.ShowDialog()
+            fr.Dispose()
             ' The list is reloaded after the dialog closes, whether or not anything was saved.
             actualizar()
         End If
@@ -102,6 +103,7 @@ Public Class Firmas
     Private Sub btnNuevo_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNuevo.ItemClick
         Dim fr As New FirmasEdit
         fr.ShowDialog()
+        fr.Dispose()
         actualizar()
     End Sub
 
