@@ -51,7 +51,9 @@ Public Class FirmasEdit
             mensaje_confir.Titulo = "Pregunta"
             mensaje_confir.Mensaje = "¿Esta seguro de Guardar los datos?"
             mensaje_confir.ShowDialog()
-            If mensaje_confir.Respuesta = True Then
+            Dim respuesta As Boolean = (mensaje_confir.Respuesta = True)
+            mensaje_confir.Dispose()
+            If respuesta Then
                 preparar()
                 ' Idfirma 0 inserts; any other value updates.
                 If (Idfirma = 0) Then
