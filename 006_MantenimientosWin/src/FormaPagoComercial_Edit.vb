@@ -147,7 +147,7 @@ Public Class FormaPagoComercial_Edit
             BE.Forma_PagoVenta = txtDesc.EditValue
             BE.Flag_Solicita_AP = chkSolicitaAP.EditValue
             BE.Abreviado = txtAbrev.EditValue
-            BE.Imagen = GetJpegBytesForImage(peImagen.Image)
+            BE.Imagen = If(peImagen.Image Is Nothing, Nothing, GetJpegBytesForImage(peImagen.Image))
 
             ' rgTarjeta keeps its value while disabled, so both card flags are written on every
             ' save, whatever the payment type. If EditValue matches neither item, the flags keep
@@ -314,7 +314,7 @@ Public Class FormaPagoComercial_Edit
         Using ms As New MemoryStream()
             ' Specify the Jpeg format when calling Save.
             theImage.Save(ms, ImageFormat.Jpeg)
-            Return ms.GetBuffer()
+            Return ms.ToArray()
         End Using
     End Function
 

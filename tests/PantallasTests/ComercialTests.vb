@@ -413,4 +413,20 @@ Public Class ComercialTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FormaDePagoNuevaSinImagenSeGraba()
+        Dim nombre = "PAGO HC " & Now.Ticks Mod 100000000
+        Try
+            Using pantalla As New FormaPagoComercial_Edit
+                pantalla.Show()
+                Ctl(pantalla, "txtDesc").EditValue = nombre
+                Ctl(pantalla, "txtAbrev").EditValue = "HC"
+                pantalla.Grabar()
+            End Using
+            Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM forma_pago_venta WHERE forma_pagoventa = @n AND imagen IS NULL", "@n", nombre)))
+        Finally
+            Ejecutar("DELETE FROM forma_pago_venta WHERE forma_pagoventa = @n", "@n", nombre)
+        End Try
+    End Sub
+
 End Class
