@@ -17,6 +17,7 @@ Public Class FrmBandejaVentasEC
             dtListaColasActivas = TelviZo.BusinessLogic.BandejaColas_BL.Listar_Nombres_Colas_Activas
 
             For Each dr_cola As DataRow In dtListaColasActivas.Rows
+            Try
 
                 dtVentasTiendas = TelviZo.BusinessLogic.BandejaColas_BL.Listar_Todos_NUEVO(dr_cola("queue"))
 
@@ -38,14 +39,19 @@ Public Class FrmBandejaVentasEC
                             'se actualiza bandeja ventas
                             TelviZo.BusinessLogic.BandejaColas_BL.Actualizar(CStr(dr("secuencial")), "42", "1")
                         Catch ex As Exception
+                            System.Diagnostics.Trace.TraceError("Error cargando pedido " & CStr(dr("secuencial")) & ": " & ex.ToString())
                         End Try
 
                     End If
                 Next
 
+            Catch ex As Exception
+                System.Diagnostics.Trace.TraceError("Error procesando cola " & dr_cola("queue").ToString() & ": " & ex.ToString())
+            End Try
             Next
 
         Catch ex As Exception
+            System.Diagnostics.Trace.TraceError("Error listando colas activas: " & ex.ToString())
         End Try
 
         TimerReactivar.Start()

@@ -47,7 +47,7 @@ Public Class FrmBandejaVentasTiendas
                         ' this update and moves to the next row.
                         BandejaColas_BL.ActualizarMQ(row("secuencial"), "42", "1")
                     Catch ex As Exception
-
+                        System.Diagnostics.Trace.TraceError("ProcesarVentas secuencial " & row("secuencial").ToString() & ": " & ex.ToString())
                     End Try
                 End If
 
