@@ -19,7 +19,8 @@ Partial Class FrmBandejaVentasTiendas
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.TimerReactivar = New System.Windows.Forms.Timer()
+        Me.components = New System.ComponentModel.Container()
+        Me.TimerReactivar = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'TimerReactivar
