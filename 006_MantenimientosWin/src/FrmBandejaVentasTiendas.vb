@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports Newtonsoft.Json
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
@@ -22,6 +23,7 @@ Public Class FrmBandejaVentasTiendas
 
 
             For Each row As DataRow In dtVentasTiendas.Rows
+                Try
                 If IsDBNull(row("IDPERSONA")) Then
                     row("IDPERSONA") = Persona_BL.IdPersonaOnline(row("destination"))
                 End If
@@ -50,6 +52,9 @@ Public Class FrmBandejaVentasTiendas
                         System.Diagnostics.Trace.TraceError("ProcesarVentas secuencial " & row("secuencial").ToString() & ": " & ex.ToString())
                     End Try
                 End If
+                Catch exFila As Exception
+                    Trace.TraceError("ProcesarVentas secuencial " & row("secuencial").ToString() & ": " & exFila.ToString())
+                End Try
 
             Next
         Catch ex As Exception
