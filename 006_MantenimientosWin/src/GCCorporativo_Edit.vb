@@ -92,7 +92,11 @@ Public Class GCCorporativo_Edit
                 ' Nuevo_Corporativo has returned True for that code.
                 Dim resultado As Boolean = BL.Genera_Voucher_Contable_GC_Corporativo(BEGiftPos.Gift_Card)
 
-                AlertControl1.Show(Me, "Nuevo Registro", "Se grabo la agencia", "Ok", My.Resources.ok)
+                If resultado Then
+                    AlertControl1.Show(Me, "Nuevo Registro", "Se grabo la agencia", "Ok", My.Resources.ok)
+                Else
+                    AlertControl1.Show(Me, "Error", "Se grabo la gift card pero no se genero el voucher contable", "error", My.Resources.problema)
+                End If
                 ' Tag becomes "1" only on a successful save, set before Close so the caller can
                 ' read it.
                 Me.Tag = "1"
