@@ -56,12 +56,18 @@ Partial Public Class GastosFabricacion
             ' Compute returns DBNull when the table has no rows, so the consumption part falls
             ' back to 0. Only the service sum is rounded. For example, services of 120.456 and
             ' consumption of 30 give 120.46 + 30 = 150.46.
+            If Id = 0 Then
+                txtCostoTotalSoles.EditValue = Math.Round(importe_costo_soles, 2)
+                txtCostoTotalDolares.EditValue = Math.Round(importe_costo_dolares, 2)
+                txtUnidadesProduccion.EditValue = 0
+            Else
             txtCostoTotalSoles.EditValue = Math.Round(importe_costo_soles, 2) + IIf(IsDBNull(TBDetalleConsumo.Compute("sum(costo_movimiento)", "")) = True, 0, TBDetalleConsumo.Compute("sum(costo_movimiento)", ""))
             txtCostoTotalDolares.EditValue = Math.Round(importe_costo_dolares, 2) + IIf(IsDBNull(TBDetalleConsumo.Compute("sum(costo_movimientod)", "")) = True, 0, TBDetalleConsumo.Compute("sum(costo_movimientod)", ""))
 
             ' Units produced are the sum of the produccion column over the order's detail rows,
             ' with 0 when there are none.
             txtUnidadesProduccion.EditValue = IIf(IsDBNull(TB.Compute("sum(produccion)", "")) = True, 0, TB.Compute("sum(produccion)", ""))
+            End If
 
             recalcular()
 
@@ -75,8 +81,10 @@ Partial Public Class GastosFabricacion
         Dim costo_d As Decimal = 0
         ' Unit cost is the total divided by the units, read from the editors as shown. For
         ' example, 150.46 / 40 = 3.7615, which displays as 3.76.
-        costo = txtCostoTotalSoles.EditValue / txtUnidadesProduccion.EditValue
-        costo_d = txtCostoTotalDolares.EditValue / txtUnidadesProduccion.EditValue
+        If txtUnidadesProduccion.EditValue <> 0 Then
+            costo = txtCostoTotalSoles.EditValue / txtUnidadesProduccion.EditValue
+            costo_d = txtCostoTotalDolares.EditValue / txtUnidadesProduccion.EditValue
+        End If
 
         txtCostoUnitarioProduccionSoles.EditValue = Math.Round(costo, 2)
         txtCostoUnitarioProduccionDolares.EditValue = Math.Round(costo_d, 2)
@@ -298,6 +306,7 @@ Partial Public Class GastosFabricacion
             verDetalleOC()
             gvOrden.BestFitColumns()
         End If
+        f.Dispose()
 
     End Sub
 

@@ -190,6 +190,13 @@ Public Class PantallasDevExpressTests
             Assert.Equal(120D, CDec(DirectCast(Ctl(pantalla, "txtUnidadesProduccion"), DevExpress.XtraEditors.BaseEdit).EditValue))
             Assert.True(DirectCast(DirectCast(Ctl(pantalla, "gcOrden"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Columns.Contains("importe_soles"))
         End Using
+        ' An order with no production lines yet: its unit cost is 0, not left unset by a division by zero.
+        Dim vacia As New Produccion_BE With {.FECHA_INICIO = Today, .FECHA_CIERRE = Today.AddDays(20), .CODIGO_ESTADO = "01", .DETALLES = New System.Collections.Generic.List(Of Produccion_BE.DetalleBE)}
+        Assert.True(New TelviZo.BusinessLogic.Produccion_BL().nuevo(vacia))
+        Using pantalla As New GastosFabricacion With {.Id = vacia.IDOT}
+            pantalla.Show()
+            Assert.Equal(Of Object)(0D, DirectCast(Ctl(pantalla, "txtCostoUnitarioProduccionSoles"), DevExpress.XtraEditors.BaseEdit).EditValue)
+        End Using
     End Sub
 
     <Fact>
