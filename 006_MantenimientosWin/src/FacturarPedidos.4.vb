@@ -378,7 +378,7 @@ Partial Public Class FacturarPedidos
                 cboSeriesAlmacen.Visible = False
                 lblSerieAlmacen.Visible = False
                 txtNumeroDocumentoAlmacen.Visible = False
-                txtNumeroDocumentoAlmacen.Visible = False
+                lblNumeroAlmacen.Visible = False
 
                 rgDocumentoAlmacen.Visible = False
             End If

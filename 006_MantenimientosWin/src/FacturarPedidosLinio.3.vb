@@ -346,7 +346,7 @@ Partial Public Class FacturarPedidosLinio
                 cboSeriesAlmacen.Visible = False
                 lblSerieAlmacen.Visible = False
                 txtNumeroDocumentoAlmacen.Visible = False
-                txtNumeroDocumentoAlmacen.Visible = False
+                lblNumeroAlmacen.Visible = False
                 rgDocumentoAlmacen.Visible = False
 
             End If

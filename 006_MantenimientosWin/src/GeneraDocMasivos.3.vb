@@ -175,7 +175,7 @@ Partial Public Class GeneraDocMasivos
             cboSeriesAlmacen.Visible = False
             lblSerieAlmacen.Visible = False
             txtNumeroDocumentoAlmacen.Visible = False
-            txtNumeroDocumentoAlmacen.Visible = False
+            lblNumeroAlmacen.Visible = False
             rgDocumentoAlmacen.Visible = False
         Else
             If rgDocumentoAlmacen.EditValue = "005" Then
