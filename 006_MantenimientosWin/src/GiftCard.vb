@@ -8,6 +8,8 @@ Public Class GiftCard
     Dim TB As New DataTable
     Dim TBDet As New DataTable
     Dim msg_error As String
+    Dim msg_error_det As String
+    Dim giftCardSel As Object
 
     Public Sub inicio()
         ' The default range runs from the first of the current month to today.
@@ -96,7 +98,7 @@ Public Class GiftCard
     Public Sub actualizar_fin()
         beProgreso.Visibility = BarItemVisibility.Never
         bloqueaBotones(True)
-        ' Both the list and the detail load report failures through msg_error. It is cleared after
+        ' The list load reports failures through msg_error. It is cleared after
         ' the alert so the next load is not treated as failed.
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
@@ -154,7 +156,8 @@ Public Class GiftCard
     Public Sub verDetalle()
         ' RunWorkerAsync throws if the worker is still running, so a click during a detail load is
         ' ignored rather than queued.
-        If gvPrincipal.GetFocusedRowCellValue("gift_card") <> Nothing AndAlso Not BackgroundWorker1.IsBusy Then
+        If gvPrincipal.GetFocusedRowCellValue("gift_card") <> Nothing AndAlso Not BackgroundWorker1.IsBusy AndAlso Not hiloDatos.IsBusy Then
+            giftCardSel = gvPrincipal.GetFocusedRowCellValue("gift_card")
             beProgreso.Visibility = BarItemVisibility.Always
             bloqueaBotones(False)
             BackgroundWorker1.RunWorkerAsync()
@@ -162,18 +165,18 @@ Public Class GiftCard
     End Sub
     Public Sub verDetalleInicio()
         Try
-            ' The detail is loaded for the focused card code, and each load replaces TBDet.
-            TBDet = Gift_Card_Sede_Central_BL.ListaDetalle(gvPrincipal.GetFocusedRowCellValue("gift_card"))
+            ' The detail is loaded for the card code taken on the UI thread, and each load replaces TBDet.
+            TBDet = Gift_Card_Sede_Central_BL.ListaDetalle(giftCardSel)
         Catch ex As Exception
-            msg_error = ex.Message
+            msg_error_det = ex.Message
         End Try
     End Sub
     Public Sub VerDetalleFin()
         beProgreso.Visibility = BarItemVisibility.Never
         bloqueaBotones(True)
-        If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
-            msg_error = ""
+        If msg_error_det <> "" Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error_det, My.Resources.problema)
+            msg_error_det = ""
         Else
             gcDetalle.DataSource = TBDet
             gvDetalle.BestFitColumns()
