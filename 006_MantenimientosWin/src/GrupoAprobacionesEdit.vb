@@ -192,8 +192,8 @@ Public Class GrupoAprobacionesEdit
             TBCuentas.AcceptChanges()
             TBPlanContable.AcceptChanges()
             Me.txtgrupo.Focus()
-            ' Rows added with an empty user still count here.
-            If TB.Rows.Count = 0 Then
+            ' A row added with an empty user also stops the save.
+            If TB.Rows.Count = 0 OrElse TB.Select("ISNULL(codigo_usuario,'') = ''").Length > 0 Then
                 AlertControl1.Show(Me, "Proceso denegado", "Elija un usuario por lo menos para el grupo.", "", My.Resources.problema)
                 Return
             End If
