@@ -16,9 +16,10 @@ Public Class GrupoAprobadores
     End Sub
 
     Public Sub actualizar()
+        ' RunWorkerAsync throws if a load is still running, so a call made before hilo_fin runs
+        ' is skipped.
+        If BackgroundWorker1.IsBusy Then Return
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-        ' RunWorkerAsync throws if a load is still running, so this must not be called again
-        ' before hilo_fin runs.
         BackgroundWorker1.RunWorkerAsync()
     End Sub
 
@@ -29,7 +30,7 @@ Public Class GrupoAprobadores
         Try
             TBAprobaciones = Aprobaciones_BL.traerCabecerasGrupoAprobaciones
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -58,6 +59,9 @@ Public Class GrupoAprobadores
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            AlertControl1.Show(Me, "Error", "No se pudieron cargar los grupos de aprobadores: " & e.Error.Message, "error", My.Resources.problema)
+        End If
         hilo_fin()
     End Sub
 
