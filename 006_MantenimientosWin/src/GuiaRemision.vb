@@ -356,7 +356,7 @@ Public Class GuiaRemision
 
                 Dim FrmNew As New ParteEdit
                 FrmNew.IdRegistro = GridView1.GetFocusedRowCellValue("idkardex")
-                FrmNew.Codigo_Documento = "005"
+                FrmNew.Codigo_Documento = If(GuiaIngreso, "040", "005")
 
                 FrmNew.Tag = "GUIA-REMISION-" & GridView1.GetFocusedRowCellValue("idkardex")
                 FrmNew.MdiParent = Me.MdiParent
@@ -410,7 +410,7 @@ Public Class GuiaRemision
                                 ' The series is padded to 3 digits and the number to 7. For
                                 ' example, series 1 and number 45 become "001-0000045".
                                 n = CInt(GridView1.GetFocusedRowCellValue("numero_serie")).ToString("000")
-                                If Kardex_BL.Anula(GridView1.GetFocusedRowCellValue("idkardex"), GridView1.GetFocusedRowCellValue("idauditoria"), n & "-" & CInt(GridView1.GetFocusedRowCellValue("numero_documento")).ToString("0000000"), cbAlmacen.EditValue, GridView1.GetFocusedRowCellValue("idvoucher")) Then
+                                If Kardex_BL.Anula(GridView1.GetFocusedRowCellValue("idkardex"), GridView1.GetFocusedRowCellValue("idauditoria"), n & "-" & CInt(GridView1.GetFocusedRowCellValue("numero_documento")).ToString("0000000"), GridView1.GetFocusedRowCellValue("idalmacen"), GridView1.GetFocusedRowCellValue("idvoucher")) Then
                                     AlertControl1.Show(Me, "Anulado", "Se anulo el Parte de Salida N°: " & documento, "", My.Resources.ok)
 
                                     Dim iTransferencia As Integer
@@ -456,7 +456,7 @@ Public Class GuiaRemision
                 ' Only an already voided guide can be deleted, so deletion always comes after
                 ' Anular.
                 If GridView1.GetFocusedRowCellValue("codigo_estado") = "05" Then
-                    If GridView1.GetFocusedRowCellValue("flag_facturacion") = "S" Then
+                    If GridView1.GetFocusedRowCellValue("flag_facturado") = "S" Then
                         AlertControl1.Show(Me, "Denegado", "No puede Eliminar una Guía que fue Facturada.", "", My.Resources.problema)
                         Exit Sub
                     End If
