@@ -15,6 +15,8 @@ Public Class GuiaRemisionCorporativo
     Dim TBAlmacenes As New DataTable
     Dim fechaIni As Date
     Dim fechaFin As Date
+    Dim flagTRF As Boolean
+    Dim idAlmacenesSel As String
     Dim Msje_Error As String
     Dim IdAlmacen As Integer
     Dim BESucursal As New Sucursal_BE
@@ -233,6 +235,8 @@ Public Class GuiaRemisionCorporativo
             ' null input, so a date is expected here.
             fechaIni = deFechaInicio.EditValue
             fechaFin = deFechaFin.EditValue
+            flagTRF = chkFlagTRF.EditValue
+            idAlmacenesSel = cboAlmacenes.EditValue
 
             BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             btnNuevo.Enabled = False
@@ -258,7 +262,7 @@ Public Class GuiaRemisionCorporativo
         Try
             Dim vFiltro = ""
 
-            If chkFlagTRF.EditValue Then
+            If flagTRF Then
                 ' This clause ends in "and " and relies on the codigo_documento clause appended
                 ' next to complete the expression. It must stay before that line.
                 vFiltro += " idreposicion in (select idreposicion from reposiciones_cabecera where idtipo in (5,6,7)) and a.idalmacen not in (47) and  "
@@ -268,7 +272,7 @@ Public Class GuiaRemisionCorporativo
             ' cboAlmacenes.EditValue holds the checked idalmacen values as a comma-separated list,
             ' and it is pasted as-is into the IN list. Changing ValueMember or the list format
             ' changes this SQL.
-            vFiltro += " and a.idalmacen in (" & cboAlmacenes.EditValue & ")"
+            vFiltro += " and a.idalmacen in (" & idAlmacenesSel & ")"
             TB = Kardex_BL.ListaGuiasCorporativo(fechaIni, fechaFin, vFiltro)
         Catch ex As Exception
             Msje_Error = ex.Message
