@@ -107,9 +107,9 @@ Public Class GuiasMasivaDet
 
             TBDet.Columns.Add("atender_ahora", GetType(Decimal))
             For Each Fila As DataRow In TBDet.Rows
-                ' Each row starts out proposing the full ordered quantity, not what is still
-                ' pending.
-                Fila("atender_ahora") = Fila("cantidad")
+                ' Each row starts out proposing what is still pending: ordered minus already
+                ' served minus sent to warehouse.
+                Fila("atender_ahora") = CDec(Fila("cantidad")) - CDec(Fila("cantidad_atendida")) - CDec(Fila("atendido_almacen"))
             Next
 
             ' Marks the prefilled values as original so rows do not start out as Modified.
