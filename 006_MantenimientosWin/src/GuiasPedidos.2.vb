@@ -35,9 +35,9 @@ Partial Public Class GuiasPedidos
 
             personaliza()
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
-        ' Set even when loading failed, because the exception above is swallowed.
+        ' Set even when loading failed, after the alert above has been shown.
         init = True
     End Sub
 
