@@ -28,12 +28,12 @@ Partial Public Class GuiasPedidos
             TB.AcceptChanges()
 
             If ConfigurationManager.AppSettings("flag_salidaSinStock") = "N" Then
-                ' Stock is checked only for this one product code. It compares the row's cantidad
-                ' column, not atender_ahora. The first shortfall stops the whole run before any
-                ' guide is written.
+                ' Stock is checked only for this one product code. It compares the row's
+                ' atender_ahora column, the quantity shipped now. The first shortfall stops the
+                ' whole run before any guide is written.
                 For Each fi As DataRow In TB.Select("codigo_producto='P13MCPN927TOP30'")
                     Dim stock As Decimal = Kardex_BL.buscarStock(fi("codigo_producto"), cbAlmacen.EditValue)
-                    If (stock < fi("cantidad")) Then
+                    If (stock < fi("atender_ahora")) Then
                         AlertControl1.Show(Me, "Denegado", "La cantidad del código: " & fi("codigo_producto") & " supero el stock disponible en el almacén.", "", My.Resources.problema)
                         Return
                     Else
@@ -386,13 +386,13 @@ Partial Public Class GuiasPedidos
     End Sub
     Public Sub verDetalle()
 
-        btnGenerar.Enabled = False
-        lblProgreso.Visible = True
-        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-
         If gvPrincipal.GetFocusedRowCellValue("idpedido") = Nothing Then
             Return
         End If
+
+        btnGenerar.Enabled = False
+        lblProgreso.Visible = True
+        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         cbAlmacen.EditValue = gvPrincipal.GetFocusedRowCellValue("idalmacen")
         gcPrincipal.Enabled = False
         ' The grid stays disabled until verdetalleFin, so another click cannot start this worker

@@ -278,6 +278,9 @@ Public Class ComercialTests
             ' Choosing the company filters the order's lines by their company's column.
             Ctl(pantalla, "cboEmpresas").EditValue = 1
             Assert.Equal("[idempresa]=1", Ctl(pantalla, "gvDetalle").Columns("idempresa").FilterInfo.FilterString)
+            ' A click on the orders' grid before any search (no order in it) leaves Generar usable.
+            pantalla.verDetalle()
+            Assert.True(Ctl(pantalla, "btnGenerar").Enabled)
         End Using
     End Sub
 
