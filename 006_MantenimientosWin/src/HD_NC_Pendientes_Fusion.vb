@@ -22,7 +22,7 @@ Public Class HD_NC_Pendientes_Fusion
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         bloqueaBotones(True)
         If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
+            AlertControl1.Show(Me, "Error", "No se pudieron cargar los datos pendientes", msg_error, My.Resources.problema)
             ' Cleared so the next successful load is not reported as an error.
             msg_error = ""
         Else
