@@ -7,6 +7,8 @@ Public Class HD_Visor_NC
     Dim TB As New DataTable()
     Dim msg_error As String
     Dim BL
+    Dim fecha_inicio As Object
+    Dim fecha_fin As Object
 
     Sub inicio()
         ' Range runs from the 1st of this month to today; on the 17th it covers days 1 to 17.
@@ -37,13 +39,15 @@ Public Class HD_Visor_NC
         btnActualizar.Enabled = False
         btnExportar.Enabled = False
         btnBuscar.Enabled = False
+        fecha_inicio = deFechaInicio.EditValue
+        fecha_fin = deFechaFin.EditValue
         hiloDatos.RunWorkerAsync()
     End Sub
 
     Sub actualizar_inicio()
         Try
             ' On failure TB keeps the previous table and only msg_error carries the error.
-            TB = Help_Desk_BL.Lista_NC_HD(deFechaInicio.EditValue, deFechaFin.EditValue)
+            TB = Help_Desk_BL.Lista_NC_HD(fecha_inicio, fecha_fin)
         Catch ex As Exception
             msg_error = ex.Message
         End Try
