@@ -15,6 +15,8 @@ Public Class Historial_OP
     Dim fechaIni As Date
     Dim fechaFin As Date
     Dim msg_error As String 'validacion de errors en el hilo
+    Dim msg_error_det As String 'validacion de errors en el hilo del detalle
+    Dim idDetalle As Object
     Dim BLProduccion As New Produccion_BL
     Public Sub New()
         InitializeComponent()
@@ -64,7 +66,7 @@ Public Class Historial_OP
         ' Runs on the worker thread. Errors are kept in msg_error rather than thrown, since the
         ' completed handlers never read e.Error.
         Try
-            TB = BLProduccion.traer_historial(deFechaInicio.EditValue, deFechaFin.EditValue)
+            TB = BLProduccion.traer_historial(fechaIni, fechaFin)
         Catch ex As Exception
             msg_error = ex.Message
         End Try
@@ -79,7 +81,7 @@ Public Class Historial_OP
         btnActualizar.Enabled = True
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         ' On error TB is not bound, so the grid keeps the previous result. msg_error is cleared
-        ' because both workers share it.
+        ' so the next refresh starts without an error.
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.Resources.problema)
             msg_error = ""
@@ -126,26 +128,26 @@ Public Class Historial_OP
         ' Nothing is loaded when no row is focused.
         If valorFocus <> Nothing Then
             beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-            ' The grid stays disabled while the detail loads, so the focused row cannot change
-            ' before traerDetalleInicio reads it, and a second click cannot restart hiloDetalle
-            ' while it is busy.
+            ' The grid stays disabled while the detail loads, so a second click cannot restart
+            ' hiloDetalle while it is busy.
             gcPrincipal.Enabled = False
+            idDetalle = valorFocus
             hiloDetalle.RunWorkerAsync()
         End If
     End Sub
     Public Sub traerDetalleInicio()
         Try
-            TBDet = BLProduccion.traerDetallePorID(gvPrincipal.GetFocusedRowCellValue("IDOT"))
+            TBDet = BLProduccion.traerDetallePorID(idDetalle)
         Catch ex As Exception
-            msg_error = ex.Message
+            msg_error_det = ex.Message
         End Try
     End Sub
     Public Sub traerDetalleFin()
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         gcPrincipal.Enabled = True
-        If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.Resources.problema)
-            msg_error = ""
+        If msg_error_det <> "" Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error_det, My.Resources.Resources.problema)
+            msg_error_det = ""
         Else
             gcDetalle.DataSource = TBDet
             gvDetalle.BestFitColumns()
