@@ -73,6 +73,8 @@ Public Class Importaciones
         btnAuditoria.Enabled = False
         btnBuscar.Enabled = False
         btnActualizar.Enabled = False
+        btnActivar.Enabled = False
+        gcPrincipal.Enabled = False
         lblProgreso.Visible = True
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         ' RunWorkerAsync throws if the worker is still busy, so the buttons that start a reload
@@ -105,6 +107,8 @@ Public Class Importaciones
         btnAuditoria.Enabled = True
         btnBuscar.Enabled = True
         btnActualizar.Enabled = True
+        btnActivar.Enabled = True
+        gcPrincipal.Enabled = True
         lblProgreso.Visible = False
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         ' On error the grid keeps its previous data; msg_error is cleared so the next load is not
