@@ -208,20 +208,20 @@ Partial Public Class ImportacionesEdit
                 ' recalculaDetalle; otherwise they keep their previous values.
                 If TBResultado.Columns.Contains("totalcostounitariosoles") Then
 
-                    txtTotalEstimado.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(txtTotalRecepcion.EditValue))
-                    txtTotalEstimadoME.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(txtTotalRecepcionME.EditValue))
+                    txtTotalEstimado.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(IIf(txtTotalRecepcion.EditValue = "", "0.0", txtTotalRecepcion.EditValue)))
+                    txtTotalEstimadoME.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(IIf(txtTotalRecepcionME.EditValue = "", "0.0", txtTotalRecepcionME.EditValue)))
                     ' An empty expense table gives DBNull from Compute; it is shown as zero.
                     txtGastoReal.EditValue = String.Format("{0:#,###.00}", IIf(TBGastos.Compute("Sum(importe_total_mn)", "").ToString = "", 0, TBGastos.Compute("Sum(importe_total_mn)", "")))
                     txtGastoRealME.EditValue = String.Format("{0:#,###.00}", IIf(TBGastos.Compute("Sum(importe_total_me)", "").ToString = "", 0, TBGastos.Compute("Sum(importe_total_me)", "")))
-                    txtTotalReal.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(txtTotalPedido.EditValue) + Decimal.Parse(IIf(txtGastoReal.EditValue = "", 0, txtGastoReal.EditValue)))
-                    txtTotalRealME.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(txtTotalPedidoME.EditValue) + Decimal.Parse(IIf(txtGastoRealME.EditValue = "", 0, txtGastoRealME.EditValue)))
+                    txtTotalReal.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(IIf(txtTotalPedido.EditValue = "", 0, txtTotalPedido.EditValue)) + Decimal.Parse(IIf(txtGastoReal.EditValue = "", 0, txtGastoReal.EditValue)))
+                    txtTotalRealME.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(IIf(txtTotalPedidoME.EditValue = "", 0, txtTotalPedidoME.EditValue)) + Decimal.Parse(IIf(txtGastoRealME.EditValue = "", 0, txtGastoRealME.EditValue)))
 
                     ' Real factor = (real total / ordered total − 1) × 100. Example: ordered
                     ' 10,000.00 plus expenses 1,500.00 gives a real total of 11,500.00, and 11,500
-                    ' / 10,000 − 1 = 0.15, shown as 15.00 %. An ordered total of zero throws a
-                    ' divide-by-zero, which ends the setup through the handler.
-                    txtFactorReal.EditValue = String.Format("{0:#,###.00}", (Decimal.Parse(txtTotalReal.EditValue.ToString) / Decimal.Parse(IIf(txtTotalPedido.EditValue.ToString = "", 0, txtTotalPedido.EditValue)) - 1) * 100) & " %"
-                    txtFactorRealME.EditValue = String.Format("{0:#,###.00}", (Decimal.Parse(txtTotalRealME.EditValue.ToString) / Decimal.Parse(IIf(txtTotalPedidoME.EditValue.ToString = "", 0, txtTotalPedidoME.EditValue)) - 1) * 100) & " %"
+                    ' / 10,000 − 1 = 0.15, shown as 15.00 %. An ordered total of zero leaves the
+                    ' real factor as it was.
+                    If Decimal.Parse(IIf(txtTotalPedido.EditValue.ToString = "", 0, txtTotalPedido.EditValue)) <> 0 Then txtFactorReal.EditValue = String.Format("{0:#,###.00}", (Decimal.Parse(txtTotalReal.EditValue.ToString) / Decimal.Parse(IIf(txtTotalPedido.EditValue.ToString = "", 0, txtTotalPedido.EditValue)) - 1) * 100) & " %"
+                    If Decimal.Parse(IIf(txtTotalPedidoME.EditValue.ToString = "", 0, txtTotalPedidoME.EditValue)) <> 0 Then txtFactorRealME.EditValue = String.Format("{0:#,###.00}", (Decimal.Parse(txtTotalRealME.EditValue.ToString) / Decimal.Parse(IIf(txtTotalPedidoME.EditValue.ToString = "", 0, txtTotalPedidoME.EditValue)) - 1) * 100) & " %"
 
                 End If
                 lblPorcentaje.Visible = True
