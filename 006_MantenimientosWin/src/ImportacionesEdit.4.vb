@@ -56,6 +56,9 @@ Partial Public Class ImportacionesEdit
                 Dim gridColumnaSQuitar As New GridColumn
                 gridColumnaSQuitar = gvResultado.Columns.ColumnByFieldName(NameColumnas)
                 gvResultado.Columns.Remove(gridColumnaSQuitar)
+                For i As Integer = gvResultado.GroupSummary.Count - 1 To 0 Step -1
+                    If gvResultado.GroupSummary(i).FieldName = NameColumnas Then gvResultado.GroupSummary.RemoveAt(i)
+                Next
                 TBDet.Columns.Remove(NameColumnas)
             End If
 
@@ -91,7 +94,7 @@ Partial Public Class ImportacionesEdit
 
                 If gvResultado.Columns.Contains(_gridColumna) = False Then
 
-                    Dim grdColumn As DataColumn = TBDet.Columns.Add(NameColumnas, GetType(String))
+                    Dim grdColumn As DataColumn = TBDet.Columns.Add(NameColumnas, GetType(Decimal))
                     grdColumn.Caption = Concepto_resultado
 
                     _gridColumna = New GridColumn
@@ -252,13 +255,13 @@ Partial Public Class ImportacionesEdit
                 txtFactorEstimadoME.EditValue = gvOrden.GetFocusedRowCellValue("porcentaje").ToString & " %"
 
                 ' The estimated total is taken as the received total.
-                txtTotalEstimado.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(txtTotalRecepcion.EditValue))
-                txtTotalEstimadoME.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(txtTotalRecepcionME.EditValue))
+                txtTotalEstimado.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(IIf(txtTotalRecepcion.EditValue = "", "0.0", txtTotalRecepcion.EditValue)))
+                txtTotalEstimadoME.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(IIf(txtTotalRecepcionME.EditValue = "", "0.0", txtTotalRecepcionME.EditValue)))
 
                 ' Estimated expense is the order total times the focused order's percentage. For
                 ' example, 10,000 at 12 gives 1,200.
-                txtGastoEstimado.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(txtTotalPedido.EditValue) * (Decimal.Parse(gvOrden.GetFocusedRowCellValue("porcentaje").ToString) / 100))
-                txtGastoEstimadoME.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(txtTotalPedidoME.EditValue) * (Decimal.Parse(gvOrden.GetFocusedRowCellValue("porcentaje").ToString) / 100))
+                txtGastoEstimado.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(IIf(txtTotalPedido.EditValue = "", "0.0", txtTotalPedido.EditValue)) * (Decimal.Parse(gvOrden.GetFocusedRowCellValue("porcentaje").ToString) / 100))
+                txtGastoEstimadoME.EditValue = String.Format("{0:#,###.00}", Decimal.Parse(IIf(txtTotalPedidoME.EditValue = "", "0.0", txtTotalPedidoME.EditValue)) * (Decimal.Parse(gvOrden.GetFocusedRowCellValue("porcentaje").ToString) / 100))
             End If
 
             ' The empty-string checks cover sums that were DBNull, since those format to an empty
