@@ -237,7 +237,7 @@ Partial Public Class ImportacionesEdit
 
             CalcularCostos()
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
     Private Sub recalculo(ByVal fila As DataRow)
