@@ -161,7 +161,7 @@ Partial Public Class ImportacionesEdit
                         dr_detaBorrar.Delete()
                     Next
                     dt_detalles.AcceptChanges()
-                    gcProductos.DataSource = dt_detalles
+                    gcProductos.DataSource = TBDet
                     gvProductos.RefreshData()
                     dr_gasto_eliminar.Delete()
                 Next
@@ -257,7 +257,7 @@ Partial Public Class ImportacionesEdit
         If IsInitializing = False Then
 
 
-            If txtMonedaOC.EditValue <> Nothing Or (txtNroFactura.EditValue).ToString <> "" Or txtNroOrden.EditValue <> Nothing Then
+            If txtMonedaOC.EditValue <> Nothing Or Convert.ToString(txtNroFactura.EditValue) <> "" Or txtNroOrden.EditValue <> Nothing Then
                 txtTipoCambioDolares.EditValue = Tipo_Cambio_BL.Obtener_TC_Venta("02", deFechaFactura.EditValue)
                 Resultado()
             End If
@@ -275,12 +275,12 @@ Partial Public Class ImportacionesEdit
     Private Sub txtTipoCambioDolares_EditValueChanged(sender As Object, e As EventArgs) Handles txtTipoCambioDolares.EditValueChanged
         If sgvOrden = "gvOrden" Then
             gvOrden.SetFocusedRowModified()
-            ' The cell receives the selling rate for currency "02" on the invoice date, and then
-            ' the detail is recalculated.
-            gvOrden.SetFocusedRowCellValue("tipo_cambio_dolares", Tipo_Cambio_BL.Obtener_TC_Venta("02", deFechaFactura.EditValue))
+            ' The cell receives the rate entered in txtTipoCambioDolares, and then the detail is
+            ' recalculated.
+            gvOrden.SetFocusedRowCellValue("tipo_cambio_dolares", txtTipoCambioDolares.EditValue)
         Else
             gvOrdenComplementaria.SetFocusedRowModified()
-            gvOrdenComplementaria.SetFocusedRowCellValue("tipo_cambio_dolares", Tipo_Cambio_BL.Obtener_TC_Venta("02", deFechaFactura.EditValue))
+            gvOrdenComplementaria.SetFocusedRowCellValue("tipo_cambio_dolares", txtTipoCambioDolares.EditValue)
         End If
         recalculaDetalle()
     End Sub
@@ -288,13 +288,13 @@ Partial Public Class ImportacionesEdit
     Private Sub txtTipoCambio_EditValueChanged(sender As Object, e As EventArgs) Handles txtTipoCambio.EditValueChanged
         If sgvOrden = "gvOrden" Then
             gvOrden.SetFocusedRowModified()
-            ' Same lookup as the dollar rate: the "02" selling rate for deFechaFactura goes into
+            ' The rate entered in txtTipoCambio goes into
             ' tipo_cambio.
-            gvOrden.SetFocusedRowCellValue("tipo_cambio", Tipo_Cambio_BL.Obtener_TC_Venta("02", deFechaFactura.EditValue))
+            gvOrden.SetFocusedRowCellValue("tipo_cambio", txtTipoCambio.EditValue)
 
         Else
             gvOrdenComplementaria.SetFocusedRowModified()
-            gvOrdenComplementaria.SetFocusedRowCellValue("tipo_cambio", Tipo_Cambio_BL.Obtener_TC_Venta("02", deFechaFactura.EditValue))
+            gvOrdenComplementaria.SetFocusedRowCellValue("tipo_cambio", txtTipoCambio.EditValue)
 
         End If
         recalculaDetalle()
@@ -303,11 +303,11 @@ Partial Public Class ImportacionesEdit
     Private Sub txtTipoCambioSistema_EditValueChanged(sender As Object, e As EventArgs) Handles txtTipoCambioSistema.EditValueChanged
         If sgvOrden = "gvOrden" Then
             gvOrden.SetFocusedRowModified()
-            ' Same lookup again, stored in tipo_cambio_sistema.
-            gvOrden.SetFocusedRowCellValue("tipo_cambio_sistema", Tipo_Cambio_BL.Obtener_TC_Venta("02", deFechaFactura.EditValue))
+            ' The rate entered in txtTipoCambioSistema, stored in tipo_cambio_sistema.
+            gvOrden.SetFocusedRowCellValue("tipo_cambio_sistema", txtTipoCambioSistema.EditValue)
         Else
             gvOrdenComplementaria.SetFocusedRowModified()
-            gvOrdenComplementaria.SetFocusedRowCellValue("tipo_cambio_sistema", Tipo_Cambio_BL.Obtener_TC_Venta("02", deFechaFactura.EditValue))
+            gvOrdenComplementaria.SetFocusedRowCellValue("tipo_cambio_sistema", txtTipoCambioSistema.EditValue)
         End If
         recalculaDetalle()
     End Sub
