@@ -24,11 +24,8 @@ Partial Public Class ImportacionesEdit
                 ' Focus follows the row index, so the progress text and the alert read "documento"
                 ' from the row being processed. The grid rows must be in the same order as
                 ' TBParteEntrada.
-                gvParteEntrada.FocusedRowHandle = contadorPA
+                Me.Invoke(New Action(Sub() gvParteEntrada.FocusedRowHandle = contadorPA))
 
-                ' Counted before its lines are processed. If an exception stops the loop, the
-                ' count stays below the grid's row count and the form does not close.
-                contadorPA += 1
                 For Each fila As DataRow In TBItems.Rows
                     ' Only the first matching import line is used. Lines whose product is not in
                     ' the import keep their loaded costs.
@@ -53,7 +50,7 @@ Partial Public Class ImportacionesEdit
 
                         id_Almacen = Integer.Parse(item("idalmacen").ToString)
                         _codigo_producto = fila("codigo_producto").ToString
-                        lblMensaje.Text = "Procesando :" & gvParteEntrada.GetFocusedRowCellValue("documento") & " - " & _codigo_producto
+                        Me.Invoke(New Action(Sub() lblMensaje.Text = "Procesando :" & gvParteEntrada.GetFocusedRowCellValue("documento") & " - " & _codigo_producto))
 
                         ' The stock history for this product and warehouse is recalculated for the
                         ' current date only, before its unit costs are updated.
@@ -71,14 +68,18 @@ Partial Public Class ImportacionesEdit
                 Dim Resultado = Kardex_BL.recalculaCostosPorImportacion(TBItems, item("idauditoria"))
 
                 If Resultado Then
-                    AlertControl1.Show(Me, "Éxito", "se recalcularon todos los ingresos de la parte entrada " & gvParteEntrada.GetFocusedRowCellValue("documento").ToString(), "OK", My.Resources.ok)
+                    Me.Invoke(New Action(Sub() AlertControl1.Show(Me, "Éxito", "se recalcularon todos los ingresos de la parte entrada " & gvParteEntrada.GetFocusedRowCellValue("documento").ToString(), "OK", My.Resources.ok)))
                     ' This runs once for each entry document whose recalculation succeeded, not
                     ' once per import.
                     BLImportaciones.cambiarEstado(Id, BE.idauditoria, "15", "CAMBIO AL ESTADO CERRADO")
                 End If
+
+                ' Counted after its lines are processed. If an exception stops the loop, the
+                ' count stays below the grid's row count and the form does not close.
+                contadorPA += 1
             Next
         Catch ex As Exception
-
+            Me.Invoke(New Action(Sub() AlertControl1.Show(Me, "Error", ex.Message, "", My.Resources.problema)))
         End Try
 
     End Sub
