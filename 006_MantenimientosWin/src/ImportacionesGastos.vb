@@ -187,5 +187,6 @@ Public Class ImportacionesGastos
 
     Private Sub deFecha_EditValueChanged(sender As Object, e As EventArgs) Handles deFecha.EditValueChanged
         tipoCambio()
+        Calcular_Importe()
     End Sub
 End Class
