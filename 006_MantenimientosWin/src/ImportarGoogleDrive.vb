@@ -139,7 +139,7 @@ Public Class ImportarGoogleDrive
 
     End Sub
 
-    Private Sub btnCrearPlantilla_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCrearPlantilla.ItemClick
+    Private Async Sub btnCrearPlantilla_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCrearPlantilla.ItemClick
         Try
             Dim tituloPlantilla As String
             ' Same prefix as RutaArchivo. For IdReposicion 15 the title is "SLX-TRF-15".
@@ -148,6 +148,7 @@ Public Class ImportarGoogleDrive
             If GoogleDriveManager.GoogleDriveAPIV3.GoogleDriveConnection(rutaJson, "") Then
                 Dim tareaCrear As Task(Of String)
                 tareaCrear = Task.Run(Function() GoogleDriveManager.GoogleDriveAPIV3.createXls(tituloPlantilla, ""))
+                Await tareaCrear
                 fnCargarArchivosXls()
                 System.Diagnostics.Process.Start("https://drive.google.com/open?id=" & tituloPlantilla)
             Else
@@ -155,6 +156,7 @@ Public Class ImportarGoogleDrive
             End If
             ProgressPanel.Visible = False
         Catch ex As Exception
+            ProgressPanel.Visible = False
             AlertControl1.Show(Me, "Denegado", "No se creo la plantilla al Google Drive", ex.Message, My.Resources.Resources.problema)
         End Try
     End Sub
