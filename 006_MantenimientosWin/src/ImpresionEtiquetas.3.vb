@@ -6,6 +6,7 @@ Partial Public Class ImpresionEtiquetas
     Inherits DevExpress.XtraEditors.XtraForm
 
     Public Sub impresion()
+        Dim CommandScript_pre As StreamWriter = Nothing
         Try
             ' Seeds Rnd from the timer so temp file names vary between runs. File.CreateText
             ' overwrites a file whose name repeats.
@@ -20,7 +21,6 @@ Partial Public Class ImpresionEtiquetas
 
             Dim name_call_pre As String = Nothing
             Dim script_pre As String = Nothing
-            Dim CommandScript_pre As StreamWriter = Nothing
 
             ' The printer command template is the "codigo" column of the selected printer. It is
             ' copied into formato2 afresh for every row.
@@ -44,13 +44,12 @@ Partial Public Class ImpresionEtiquetas
                     If dr.Item("cantidad") <= 2 Then
                         cantidadOriginal = dr.Item("cantidad")
                     ElseIf dr.Item("cantidad") > 2 Then
-                        ' The Integer assignment rounds the halved quantity to the nearest even
-                        ' number, so 7 gives 4 and 5 gives 2.
-                        cantidadOriginal = dr.Item("cantidad") / 2
+                        ' The halved quantity is rounded up, so 7 gives 4 and 5 gives 3.
+                        cantidadOriginal = Math.Ceiling(dr.Item("cantidad") / 2)
                     End If
                 ElseIf cboImpresora.Tabla.Rows(0).Item("cantidad_columnas") = 3 Then
                     ' With three columns, 1 or 2 gives 1, 6 gives 2, 4 gives 2, 8 gives 4, 9 gives
-                    ' 3 and 7 gives 2, using the same rounding to the nearest even number.
+                    ' 3 and 7 gives 3. Even counts round to the nearest integer, odd counts round up.
                     If dr.Item("cantidad") <= 2 Then
                         cantidadOriginal = 1
                     ElseIf dr.Item("cantidad") Mod 2 = 0 Then
@@ -60,7 +59,7 @@ Partial Public Class ImpresionEtiquetas
                             cantidadOriginal = (dr.Item("cantidad") / 3) + 1
                         End If
                     ElseIf dr.Item("cantidad") > 2 Then
-                        cantidadOriginal = dr.Item("cantidad") / 3
+                        cantidadOriginal = Math.Ceiling(dr.Item("cantidad") / 3)
                     End If
                 End If
 
@@ -69,8 +68,8 @@ Partial Public Class ImpresionEtiquetas
 
                 Dim pp As Integer = formato2.LastIndexOf("@ANCHO1")
                 Dim pt As String
-                Dim pe As Integer
-                Dim ps As Integer
+                Dim pe As Integer = 0
+                Dim ps As Integer = 0
                 Dim ingnes As Integer
                 If pp <> -1 Then
                     Dim re() As String
@@ -225,8 +224,12 @@ Partial Public Class ImpresionEtiquetas
                     'FIN
 
                     formato2 = Replace(formato2, "@ANCHO4" & pt, "")
-                    ' This piece always reads "producto", whichever tab is selected.
-                    formato2 = Replace(formato2, "@PRODUCTO4", CStr(dr.Item("producto")).Substring(pe, ps).Trim)
+                    ' This piece reads the column of the selected tab.
+                    If XtraTabControl1.SelectedTabPage Is XtraTabPage1 Then
+                        formato2 = Replace(formato2, "@PRODUCTO4", CStr(dr.Item("producto")).Substring(pe, ps).Trim)
+                    Else
+                        formato2 = Replace(formato2, "@PRODUCTO4", CStr(dr.Item("descripcion")).Substring(pe, ps).Trim)
+                    End If
                 End If
 
                 pp = formato2.LastIndexOf("@ANCHO5")
@@ -305,8 +308,8 @@ Partial Public Class ImpresionEtiquetas
                 CommandScript_pre.Dispose()
 
                 ' Shell waits up to 5000 ms for print to finish, then moves on even if it is still
-                ' running.
-                Shell("print /d:" & cboImpresora.Tabla.Rows(0).Item("ruta") & " """ & name_call_pre & """", AppWinStyle.Hide, True, 5000)
+                ' running. The file is deleted once print has finished.
+                If Shell("print /d:" & cboImpresora.Tabla.Rows(0).Item("ruta") & " """ & name_call_pre & """", AppWinStyle.Hide, True, 5000) = 0 Then File.Delete(name_call_pre)
 
                 ' The buffer is appended to, so it must be cleared or the next label would resend
                 ' this one.
@@ -346,6 +349,7 @@ Partial Public Class ImpresionEtiquetas
 
         Catch ex As Exception
             ' Any error stops the remaining labels, but labels already sent stay printed.
+            If CommandScript_pre IsNot Nothing Then CommandScript_pre.Dispose()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
