@@ -174,7 +174,9 @@ Public Class ImpresionMasivaDocumentos
             dsr.Tables(0).Rows.Add(row_hijo)
         Next
 
-        Dim archivoTemporal As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+        Dim archivoBase As String = My.Computer.FileSystem.GetTempFileName
+        Dim archivoTemporal As String = archivoBase & "_repx"
+        System.IO.File.Delete(archivoBase)
         ' The series row's "archivo" text is the report layout, written to a temporary file
         ' because LoadLayout reads from a path.
         For Each s As DataRow In TBSeries.Select("numero_Serie='" & cboSeries.EditValue & "'")
@@ -194,6 +196,7 @@ Public Class ImpresionMasivaDocumentos
                 ' once per number in the range.
                 If IsNothing(TBReportePlantilla) OrElse TBReportePlantilla.Rows.Count = 0 Then
                     AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
+                    System.IO.File.Delete(archivoTemporal)
                     Return
                 End If
                 System.IO.File.WriteAllText(archivoTemporal, TBReportePlantilla.Rows(0).Item("archivo"))
@@ -204,6 +207,7 @@ Public Class ImpresionMasivaDocumentos
                 r.XrPivotGrid1.DataMember = "GUIA_REMISION"
                 r.XrPivotGrid1.BestFit()
         End Select
+        System.IO.File.Delete(archivoTemporal)
         ' "S" opens a preview per document; "N" prints directly without the margins prompt, so a
         ' long range does not stop on each one. Any other value builds the report but shows
         ' nothing.
@@ -223,7 +227,7 @@ Public Class ImpresionMasivaDocumentos
         Dim tablaMarcas As New DataTable
         Try
             Dim ds As New DataSet, index As Integer = 0, documento As Documento_Transaccion_BE,
-            persona As Persona_BE, tmoneda As String, monedaEmpresa As New Moneda_BE, p As New Producto_BE, disp = New DataTable
+            persona As New Persona_BE, tmoneda As String, monedaEmpresa As New Moneda_BE, p As New Producto_BE, disp = New DataTable
             ds = Rpt_Cuenta_Por_Cobrar_BL.Listar_Documento_Venta()
             ' An id of zero means this series and number do not exist, and the number is skipped
             ' silently.
@@ -251,7 +255,17 @@ Public Class ImpresionMasivaDocumentos
                 Dim dt As New DataTable
                 dt.Columns.Add("codigo_producto", GetType(String))
                 dt.Columns.Add("codigo_unimed", GetType(String))
-                dt.Columns.Add("descripcion", GetType(String))
+                dt.Columns.Add("producto", GetType(String))
+                dt.Columns.Add("importe_impuesto", GetType(Decimal))
+                dt.Columns.Add("descuento", GetType(Decimal))
+                dt.Columns.Add("porc_descuento", GetType(Decimal))
+                dt.Columns.Add("glosa", GetType(String))
+                dt.Columns.Add("unidad_medida", GetType(String))
+                dt.Columns.Add("numero_guia", GetType(String))
+                dt.Columns.Add("codigo_padre", GetType(String))
+                dt.Columns.Add("producto2", GetType(String))
+                dt.Columns.Add("codigo_color", GetType(String))
+                dt.Columns.Add("talla", GetType(String))
                 dt.Columns.Add("cantidad", GetType(Integer))
                 dt.Columns.Add("precio_unitario", GetType(Decimal))
                 dt.Columns.Add("importe_subtotal_item", GetType(Decimal))
@@ -266,7 +280,7 @@ Public Class ImpresionMasivaDocumentos
                         row = dt.NewRow
                         row("codigo_producto") = ""
                         row("codigo_unimed") = "01"
-                        row("descripcion") = r1("marca") & " " & documento.Glosa
+                        row("producto") = r1("marca") & " " & documento.Glosa
                         row("cantidad") = TB.Compute("sum(cantidad)", "codigo_marca='" & r1("codigo_marca") & "'")
                         row("importe_subtotal_item") = TB.Compute("sum(importe_subtotal_item)", "codigo_marca='" & r1("codigo_marca") & "'")
                         row("importe_total") = 0
@@ -364,15 +378,18 @@ Public Class ImpresionMasivaDocumentos
                 poss += 1
             Next
             ' A missing or empty layout for the series stops this document with an alert.
-            If IsDBNull(tablaSeries.Rows(poss)("archivo")) Or tablaSeries.Rows(poss)("archivo") = "" Then
+            If IsDBNull(tablaSeries.Rows(poss)("archivo")) OrElse tablaSeries.Rows(poss)("archivo") = "" Then
                 AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continuar.", "", My.Resources.problema)
                 Return
             End If
 
             Dim r As New RptDocumentoVenta
-            Dim archivoTemporal As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+            Dim archivoBase As String = My.Computer.FileSystem.GetTempFileName
+            Dim archivoTemporal As String = archivoBase & "_repx"
+            IO.File.Delete(archivoBase)
             IO.File.WriteAllText(archivoTemporal, tablaSeries.Rows(poss)("archivo"))
             r.LoadLayout(archivoTemporal)
+            IO.File.Delete(archivoTemporal)
             r.SqlConnection1.ConnectionString = Conexion()
             r.DataSource = ds
             r.pgVentas.DataSource = ds
