@@ -19,13 +19,14 @@ Partial Class ImpresionReparto
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.components = New System.ComponentModel.Container()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar2 = New DevExpress.XtraBars.Bar()
         Me.BarStaticItem1 = New DevExpress.XtraBars.BarStaticItem()
         Me.Bar3 = New DevExpress.XtraBars.Bar()
         Me.btnVistaPrevia = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
-        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController(Me.components)
         Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
