@@ -7,14 +7,16 @@ Imports System.ComponentModel
 
 ''' <summary>
 ''' Incident browser. Data loads on hiloDatos: actualizar starts it, actualizar_inicio does the
-''' fetch and actualizar_fin applies the result. TB and msg_error are the only values passed between
-''' the two sides.
+''' fetch and actualizar_fin applies the result. fecha_inicio and fecha_fin carry the date range to
+''' the worker, and TB and msg_error carry the result back.
 ''' </summary>
 Public Class Incidencias
 
 #Region "Declraciones"
     Dim TB As New DataTable
     Dim msg_error As String
+    Dim fecha_inicio As Object
+    Dim fecha_fin As Object
 #End Region
 
 #Region "Programador"
@@ -31,7 +33,7 @@ Public Class Incidencias
     End Sub
 
     Sub editar()
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("ticket") <> Nothing Then
             actualizar()
         End If
     End Sub
@@ -50,7 +52,7 @@ Public Class Incidencias
     End Sub
 
     Sub eliminar()
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("ticket") <> Nothing Then
             Dim msg = New Mensaje_Confirmacion
             msg.Titulo = "Pregunta"
             msg.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
@@ -92,6 +94,8 @@ Public Class Incidencias
         btnBuscar.Enabled = False
         btnActualizar.Enabled = False
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        fecha_inicio = deFechaInicio.EditValue
+        fecha_fin = deFechaFin.EditValue
         ' RunWorkerAsync throws if the worker is still busy. Disabling btnBuscar and btnActualizar
         ' above is what keeps a second click from reaching this line before actualizar_fin
         ' re-enables them.
@@ -103,7 +107,7 @@ Public Class Incidencias
             ' This runs on the worker thread. Exceptions are caught and kept in msg_error, so
             ' RunWorkerCompleted never sees e.Error and actualizar_fin must check msg_error
             ' itself.
-            TB = Incidencia_BL.traerIncidencias(deFechaInicio.EditValue, deFechaFin.EditValue)
+            TB = Incidencia_BL.traerIncidencias(fecha_inicio, fecha_fin)
 
         Catch ex As Exception
             msg_error = ex.Message
