@@ -14,6 +14,7 @@ Public Class IngresoCaja
     Private _codigo_banco, _cuenta_banco As String
     Private _tipo_movimiento As Integer
     Private idauditoria As Integer
+    Private voucher_fallido As Boolean
     ''' <summary>
     ''' Copied into rgTipo at load: 1 is Anticipo, 2 is Regularización.
     ''' </summary>
@@ -75,15 +76,18 @@ Public Class IngresoCaja
         Dim valide As Boolean = valida()
         If valide Then
             prepara()
+            If voucher_fallido Then Exit Sub
 
             If Idmovimiento = 0 Then
-                ' A non-positive result leaves Idmovimiento at that value. Only 0 makes the next
-                ' save try Nuevo again.
+                ' A non-positive result resets Idmovimiento to 0, so the next save tries Nuevo
+                ' again.
                 Idmovimiento = Movimiento_Cuenta_Banco_BL.Nuevo(BE, BEVou, Nothing)
                 If Idmovimiento > 0 Then
                     AlertControl1.Show(Me, "Exito", "Se guardo el ingreso a la Caja : " & cbCaja.Text, "", My.Resources.accept)
                     imprimir()
                     Me.Close()
+                Else
+                    Idmovimiento = 0
                 End If
             Else
                 Movimiento_Cuenta_Banco_BL.Actualiza(BE, BEVou)
@@ -281,10 +285,11 @@ Public Class IngresoCaja
     End Sub
     ''' <summary>
     ''' Anticipo builds two balanced lines for the amount: a debit to the box's account and a credit
-    ''' to the advance-collection account. Regularización builds one credit line. Errors are only
-    ''' shown here, so guardar still saves with whatever BEVou holds.
+    ''' to the advance-collection account. Regularización builds one credit line. Errors are
+    ''' shown here and stop guardar from saving.
     ''' </summary>
     Public Sub Grabar_Voucher()
+        voucher_fallido = False
         Try
             '------------------------------pago anticipado------------------
             Select Case rgTipo.EditValue
@@ -349,7 +354,7 @@ Public Class IngresoCaja
                     ' With an amount of 150.00, the debit here and the credit below are both
                     ' 150.00.
                     BE.Importe_Soles = st
-                    BE.Importe_Dolares = st_ * BEVou.Tipo_Cambio
+                    BE.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, st_ / BEVou.Tipo_Cambio)
 
                     leasientos.Add(BE)
                     '***************************FIN COBRO A BANCOS *************************************************
@@ -381,7 +386,7 @@ Public Class IngresoCaja
                     BE.Codigo_Moneda = BEVou.Codigo_Moneda
                     BE.Moneda = BEVou.Moneda
                     BE.Importe_Soles = st_
-                    BE.Importe_Dolares = st_ * BEVou.Tipo_Cambio
+                    BE.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, st_ / BEVou.Tipo_Cambio)
 
                     leasientos.Add(BE)
                     '***************************FIN COBRANZA ANTICIPADA MN **************************************
@@ -443,13 +448,14 @@ Public Class IngresoCaja
                     BE.Codigo_Moneda = BEVou.Codigo_Moneda
                     BE.Moneda = BEVou.Moneda
                     BE.Importe_Soles = st
-                    BE.Importe_Dolares = st_ * BEVou.Tipo_Cambio
+                    BE.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, st_ / BEVou.Tipo_Cambio)
 
                     leasientos.Add(BE)
                     BEVou.Detalles = leasientos
             End Select
 
         Catch ex As Exception
+            voucher_fallido = True
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub

@@ -478,6 +478,9 @@ Public Class PantallasPuntoVentaTests
         End Using
         Assert.True(id > 0)
         Assert.Equal(150D, CDec(Ejecutar("SELECT importe FROM movimiento_cuenta_banco WHERE codigo_banco = @b AND cuenta_banco = @c AND movimiento = @id", "@b", banco, "@c", cuenta, "@id", id)))
+        ' Its voucher's debit carries the 150 soles in dollars (divided by the rate).
+        Assert.Equal(150D, CDec(Ejecutar("SELECT ROUND(d.importe_dolares * d.tipo_cambio, 0) FROM voucher_detalle d JOIN movimiento_cuenta_banco m ON m.idvoucher = d.idvoucher " &
+                                         "WHERE m.codigo_banco = @b AND m.cuenta_banco = @c AND m.movimiento = @id AND d.dh = 'D'", "@b", banco, "@c", cuenta, "@id", id)))
         Dim recibos = Directory.GetFiles(spool).OrderBy(Function(f) File.GetLastWriteTime(f)).ToList()
         Assert.Equal(antes + 1, recibos.Count)
         Assert.Contains("Nro :" & id.ToString("000000"), File.ReadAllText(recibos.Last()))
