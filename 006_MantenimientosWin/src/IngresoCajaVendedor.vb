@@ -105,7 +105,7 @@ Public Class IngresoCajaVendedor
         ' here and passed through Msje_Error, so the completed event never sees an error.
         Msje_Error = ""
         Try
-            TB = Movimiento_Cuenta_Banco_BL.resumenIngresoPorCaja(Me.Codigo_Banco, Me.cuenta_banco, deFechaInicio.EditValue, deFechaFin.EditValue)
+            TB = Movimiento_Cuenta_Banco_BL.resumenIngresoPorCaja(Me.Codigo_Banco, Me.cuenta_banco, fechaIni, fechaFin)
 
         Catch ex As Exception
             Msje_Error = ex.Message
