@@ -156,7 +156,7 @@ Public Class InventarioEdit
                         Dim _Existe_Logo_Comercial = My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
 
                         If _Existe_Logo_Comercial = True Then
-                            peFoto.Image = Image.FromFile(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
+                            Mostrar_Foto(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                         Else
                         End If
 
@@ -164,12 +164,13 @@ Public Class InventarioEdit
                 Else
                     Dim _Existe_Genericos = My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
                     If _Existe_Genericos = True Then
-                        peFoto.Image = Image.FromFile(ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
+                        Mostrar_Foto(ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
                     Else
                         If ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                         Else
                             Dim _Existe_Logo_Comercial = My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                             If _Existe_Logo_Comercial = True Then
+                                Mostrar_Foto(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                             Else
                             End If
                         End If
@@ -178,14 +179,14 @@ Public Class InventarioEdit
             Else
                 Dim _Existe_Producto As Boolean = My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_productos_pos") & Codigo_Producto & ".JPG")
                 If _Existe_Producto = True Then
-                    peFoto.Image = Image.FromFile(ConfigurationManager.AppSettings("ruta_productos_pos") & Codigo_Producto & ".JPG")
+                    Mostrar_Foto(ConfigurationManager.AppSettings("ruta_productos_pos") & Codigo_Producto & ".JPG")
                 Else
                     If ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") = "" Or ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") = "\" Then
                         If ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                         Else
                             Dim _Existe_Logo_Comercial = My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                             If _Existe_Logo_Comercial = True Then
-                                peFoto.Image = Image.FromFile(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
+                                Mostrar_Foto(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                             Else
                             End If
 
@@ -193,12 +194,13 @@ Public Class InventarioEdit
                     Else
                         Dim _Existe_Genericos = My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
                         If _Existe_Genericos = True Then
-                            peFoto.Image = Image.FromFile(ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
+                            Mostrar_Foto(ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
                         Else
                             If ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                             Else
                                 Dim _Existe_Logo_Comercial = My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                                 If _Existe_Logo_Comercial = True Then
+                                    Mostrar_Foto(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                                 Else
                                 End If
 
@@ -211,11 +213,18 @@ Public Class InventarioEdit
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
+    Private Sub Mostrar_Foto(ByVal Ruta As String)
+        Dim _Anterior As Image = peFoto.Image
+        peFoto.Image = Image.FromFile(Ruta)
+        If _Anterior IsNot Nothing Then _Anterior.Dispose()
+    End Sub
     Public Sub Exportar()
         ' GetTempFileName creates an empty temp file. Appending the suffix gives a separate name
         ' for the export.
-        Dim _File = My.Computer.FileSystem.GetTempFileName().ToString + "_Inventario.xls"
+        Dim _Temporal As String = My.Computer.FileSystem.GetTempFileName().ToString
+        Dim _File = _Temporal + "_Inventario.xls"
         GridView1.ExportToXls(_File)
+        My.Computer.FileSystem.DeleteFile(_Temporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows associates with .xls.
         System.Diagnostics.Process.Start(_File)
@@ -256,8 +265,8 @@ Public Class InventarioEdit
         End Try
         ' Cargar and ValidaPeriodo run even if loading the lookups or the header failed.
         Cargar()
-        ' Must run after Cargar. Cargar disables btnGrabar and Cargar_Fin never re-enables it, so
-        ' this call alone decides whether saving is allowed.
+        ' Must run after Cargar. Cargar disables btnGrabar and it stays disabled while the details
+        ' load. Cargar_Fin enables it after a successful load if the period is open.
         ValidaPeriodo()
     End Sub
 
@@ -267,7 +276,7 @@ Public Class InventarioEdit
             AlertControl1.Show(Me, "Denegado", "El periodo se encuentra bloqueado, favor de coordinar con el Jefe del área.", "", My.Resources.warning)
             btnGrabar.Enabled = False
         Else
-            btnGrabar.Enabled = True
+            btnGrabar.Enabled = Not BackgroundWorker1.IsBusy AndAlso TB IsNot Nothing
         End If
     End Sub
 
@@ -300,16 +309,17 @@ Public Class InventarioEdit
     End Sub
 
     Public Sub Cargar_Fin()
-        busGeneral.Enabled = True
         btnAjuste.Enabled = True
-        btnImportar.Enabled = True
-        btnEliminar.Enabled = True
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         If Msje_Error <> "" Then
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", Msje_Error, My.Resources.problema)
         Else
             GridControl1.DataSource = TB
             GridView1.BestFitColumns()
+            busGeneral.Enabled = True
+            btnImportar.Enabled = True
+            btnEliminar.Enabled = True
+            btnGrabar.Enabled = Not Util.validaPeriodoDia(deFecha.EditValue)
         End If
     End Sub
 
@@ -349,9 +359,10 @@ Public Class InventarioEdit
                 Next
             Else
                 Dim NewRow As DataRow = TB.NewRow
-                ' A new line is numbered one past the current row count, e.g. with 3 rows it gets
-                ' secuencia 4.
-                NewRow("secuencia") = TB.Rows.Count + 1
+                ' A new line is numbered one past the highest secuencia in the table, e.g. with a
+                ' highest of 3 it gets secuencia 4.
+                Dim _Max As Object = TB.Compute("MAX(secuencia)", "")
+                NewRow("secuencia") = If(IsDBNull(_Max), 0, CInt(_Max)) + 1
                 NewRow("codigo_producto") = busGeneral.Codigo
                 NewRow("producto") = busGeneral.Descripcion
                 NewRow("cantidad") = 1
