@@ -115,10 +115,16 @@ Public Class KardexAlmacen
             ' the previous totals.
             Me.saldo = Nothing
             Me.costo = Nothing
+            Dim codigoAnterior As String = Nothing
             For Each fila As DataRow In TB.Rows
-                ' The unit balance is one running total over all rows in the order the query
-                ' returns them, and it is not restarted when the product changes. Null quantities
+                ' The unit balance is a running total over the rows in the order the query
+                ' returns them, and it is restarted when the product changes. Null quantities
                 ' count as 0, so ingresos 10 then salidas 3 gives saldo 10, then 7.
+                If CStr(fila("codigo")) <> codigoAnterior Then
+                    saldo = 0
+                    costo = 0
+                    codigoAnterior = CStr(fila("codigo"))
+                End If
                 fila("saldo") = saldo + (IIf(IsDBNull(fila("Ingresos")), 0, fila("Ingresos")) - IIf(IsDBNull(fila("Salidas")), 0, fila("Salidas")))
                 saldo += (IIf(IsDBNull(fila("Ingresos")), 0, fila("Ingresos")) - IIf(IsDBNull(fila("Salidas")), 0, fila("Salidas")))
 
@@ -260,7 +266,7 @@ Public Class KardexAlmacen
         imprimir()
     End Sub
     Public Sub imprimir()
-        If IsNothing(TB) Then
+        If IsNothing(TB) OrElse BackgroundWorker1.IsBusy Then
             Exit Sub
         End If
         Dim rpt As New Reportes.Win.RPTKardexAlmacen
@@ -268,7 +274,7 @@ Public Class KardexAlmacen
         Dim Parametros As New Hashtable
         Parametros.Add("fecha_inicio", deFechaInicio.EditValue)
         Parametros.Add("fecha_fin", deFechaFin.EditValue)
-        Parametros.Add("moneda", cbMoneda.Enabled)
+        Parametros.Add("moneda", cbMoneda.EditValue)
         Dim msgHTML As String = CStr(Util.launchReport(Parametros, TB, 5022, "KARDEX_ALMACEN", rpt, ""))
         ' A non-empty result means the report was refused, and the text explains why.
         If msgHTML <> "" Then

@@ -42,6 +42,12 @@ Public Class PantallasInventarioReposicionTests
             Assert.Equal({10D, 6D}, filas.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("saldo"))))
             Assert.Equal({50D, 30D}, filas.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("costo"))))
             Assert.Equal(6D, CDec(filas.Compute("SUM(campo_calculado)", "")))
+            ' With no product picked every product is listed, and each one's balance starts from its own rows.
+            Ctl(pantalla, "busProducto").Limpiar()
+            pantalla.actualizar_inicio()
+            pantalla.actualizar_fin()
+            filas = CType(Ctl(pantalla, "gcPrincipal").DataSource, DataTable)
+            Assert.Equal({10D, 6D}, filas.Select("codigo = '" & p & "'").Select(Function(r) CDec(r("saldo"))))
         End Using
     End Sub
 
