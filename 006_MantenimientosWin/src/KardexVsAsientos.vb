@@ -109,8 +109,8 @@ Public Class KardexVsAsientos
             Dim __filtro As String = ""
 
             ' Casting to DATE drops the time of day, so both end dates count as whole days.
-            __filtro = " AND ( CAST ( A.FECHA AS DATE ) BETWEEN '" & deFechaInicio.EditValue & _
-            "' AND '" & deFechaFin.EditValue & "') "
+            __filtro = " AND ( CAST ( A.FECHA AS DATE ) BETWEEN '" & CDate(deFechaInicio.EditValue).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & _
+            "' AND '" & CDate(deFechaFin.EditValue).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "') "
 
             ' With no warehouse checked, the query is not filtered by warehouse.
             If cboAlmacen.EditValue = "" Or cboAlmacen.EditValue = Nothing Then
