@@ -64,7 +64,7 @@ Public Class KardexVsVoucherXCuenta
     Public Sub actualizar_inicio()
         Try
             Dim where As String = ""
-            where = " AND ( CAST ( A.FECHA AS DATE ) BETWEEN '" & deFechaInicio.EditValue & "' AND '" & deFechaFin.EditValue & "') "
+            where = " AND ( CAST ( A.FECHA AS DATE ) BETWEEN '" & CDate(deFechaInicio.EditValue).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' AND '" & CDate(deFechaFin.EditValue).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "') "
             If cboAlmacen.EditValue = "" Or cboAlmacen.EditValue = Nothing Then
             Else : where &= " AND A.IDALMACEN IN ( " & listaAlmacenes(cboAlmacen.EditValue) & ") "
             End If
