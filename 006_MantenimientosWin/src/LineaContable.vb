@@ -73,7 +73,7 @@ Public Class LineaContable
     End Sub
     Public Sub anular()
         ' Rows whose codigo_estado is "05" are left as they are.
-        If (gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05") Then
+        If (gvPrincipal.GetFocusedRowCellValue("codigo_estado") IsNot Nothing AndAlso gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05") Then
             Dim f As New Mensaje_Confirmacion
             f.Titulo = "Pregunta"
             f.Mensaje = "¿Esta seguro de eliminar al Linea Contable " & gvPrincipal.GetFocusedRowCellValue("descripcion") & "?"
@@ -211,8 +211,8 @@ Public Class LineaContable
                 cboPlanContable.DataSource = Plan_Contable_BL.traerCuentas(txtAnio.EditValue)
                 ' Accounts are loaded for the focused line and the year in txtAnio; the lookup is
                 ' refreshed first so the account codes for that year display.
-                TB = BLLineaContable.traerDetalleCuentasPorID(gvPrincipal.GetFocusedRowCellValue("tipo_producto"), txtAnio.EditValue)
-                gcCuentas.DataSource = TB
+                TBDet = BLLineaContable.traerDetalleCuentasPorID(gvPrincipal.GetFocusedRowCellValue("tipo_producto"), txtAnio.EditValue)
+                gcCuentas.DataSource = TBDet
 
                 gvCuentas.BestFitColumns()
 
