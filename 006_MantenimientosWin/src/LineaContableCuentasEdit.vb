@@ -147,6 +147,7 @@ Public Class LineaContableCuentasEdit
         cboCuentaActivo.Filtro = "a.anio=" & cboPlanContable.Descripcion & " "
         cboCuentaGasto.Filtro = "a.anio=" & cboPlanContable.Descripcion & " "
         cboCuentaCosto.Filtro = "a.anio=" & cboPlanContable.Descripcion & " "
+        cboCuentaConsumo.Filtro = "a.anio=" & cboPlanContable.Descripcion & " "
 
     End Sub
 
