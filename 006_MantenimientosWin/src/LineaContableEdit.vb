@@ -176,6 +176,7 @@ Public Class LineaContableEdit
             dr("anio") = frm.anio
             TB.Rows.Add(dr)
         End If
+        frm.Dispose()
         TB.AcceptChanges()
 
         gcCuentas.DataSource = TB
@@ -218,9 +219,8 @@ Public Class LineaContableEdit
             msg.Mensaje = "¿Esta seguro de Eliminar el item seleccionado?"
             msg.ShowDialog()
             If msg.Respuesta = True Then
-                ' Every row whose anio matches the focused row's year is removed, not only the
-                ' focused row. If three rows share that year, all three go.
-                Dim roew As DataRow() = TB.Select("anio=" & gvCuentas.GetFocusedRowCellValue("anio"))
+                ' Only the focused row is removed.
+                Dim roew As DataRow() = {gvCuentas.GetFocusedDataRow()}
                 For Each dr As DataRow In roew
                     TB.Rows.Remove(dr)
                 Next
