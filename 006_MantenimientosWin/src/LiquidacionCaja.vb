@@ -23,8 +23,9 @@ Public Class LiquidacionCaja
     Sub actualizar()
 
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-        ' RunWorkerAsync throws if a load is still running, so this must not be called again
-        ' before RunWorkerCompleted has fired.
+        ' RunWorkerAsync throws if a load is still running, so a request made while one is
+        ' running is skipped.
+        If BackgroundWorker1.IsBusy Then Exit Sub
         BackgroundWorker1.RunWorkerAsync()
 
 
@@ -36,12 +37,12 @@ Public Class LiquidacionCaja
 
         Try
 
-            ' Runs on the worker thread from DoWork. If the query fails, TB keeps the previous
-            ' table, so hilo_fin binds the last results again.
+            ' Runs on the worker thread from DoWork. If the query fails, the exception is passed
+            ' on to RunWorkerCompleted and the grid is not rebound.
             TB = OrdenDistribucion_BL.traerODLiquidacionCaja(deFechaInicio.EditValue, deFechaFin.EditValue, "")
 
         Catch ex As Exception
-            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            Throw
         End Try
     End Sub
 
@@ -80,6 +81,11 @@ Public Class LiquidacionCaja
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", e.Error.Message, My.Resources.problema)
+            Exit Sub
+        End If
         hilo_fin()
     End Sub
 
