@@ -186,10 +186,10 @@ Public Class LiquidacionCajaEdit
             ' date picked on screen.
             BEMovEfectivo.Fecha = Now
             BEMovEfectivo.Ingreso_Egreso = "I"
-            ' The cash movement carries cash plus non-cash, while the cheque movement below
-            ' carries non-cash alone. For example, 500 cash and 200 in cheques give 700 here and
+            ' The cash movement carries cash alone, while the cheque movement below
+            ' carries non-cash alone. For example, 500 cash and 200 in cheques give 500 here and
             ' 200 there.
-            BEMovEfectivo.Importe = Val(txtTotalEfectivo.EditValue) + Val(txtTotalNoEfectivo.EditValue)
+            BEMovEfectivo.Importe = Val(txtTotalEfectivo.EditValue)
 
 
             BEMovEfectivo.IdPersona = cboVendedor.Tabla.Rows(0).Item("idpersona")
@@ -250,7 +250,6 @@ Public Class LiquidacionCajaEdit
                 oCheque.Flag_diferido = IIf(IsDBNull(row("flag_diferido")), "N", row("flag_diferido"))
                 oCheque.Idpersona = row("idpersona")
                 oCheque.Importe = row("importe")
-                oCheque.Codigo_moneda = row("codigo_moneda")
                 lcheques.Add(oCheque)
             Next
             BE.Cheques = lcheques
@@ -662,7 +661,7 @@ Public Class LiquidacionCajaEdit
             BEVou.Detalles = lDetalle
 
         Catch ex As Exception
-            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            Throw
         End Try
     End Sub
     Private Sub txtAnticipos_EditValueChanged(sender As Object, e As EventArgs) Handles txtAnticipos.EditValueChanged
@@ -695,7 +694,7 @@ Public Class LiquidacionCajaEdit
             Dim oVendedor As Persona_BE
             Dim archivo As String
             archivo = Configuration.ConfigurationManager.AppSettings.Item("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim objReader As StreamWriter = File.CreateText(archivo)
+            Using objReader As StreamWriter = File.CreateText(archivo)
             ' The escape sequences are written as raw text into the file and reach the printer
             ' unchanged.
             objReader.WriteLine(Chr(27) & "!" & Chr(17))
@@ -747,13 +746,14 @@ Public Class LiquidacionCajaEdit
             objReader.WriteLine(Chr(27) & "d" & Chr(8))
             objReader.WriteLine(Chr(27) & "i")
             objReader.Close()
+            End Using
             ' Shell returns without waiting for the print command to finish. The pause then blocks
-            ' the form for 3 seconds. Any exception in this method is caught, and nothing is shown
+            ' the form for 3 seconds. Any exception in this method is caught and shown
             ' to the user.
             Shell("print /d:\\localhost\bematech """ & archivo & """", AppWinStyle.Hide)
             Threading.Thread.Sleep(3000)
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 
