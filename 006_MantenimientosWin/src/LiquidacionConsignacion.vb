@@ -23,10 +23,11 @@ Public Class LiquidacionConsignacion
     Dim TBDet As New DataTable
     Dim TBTemp As New DataTable
     ''' <summary>
-    ''' Shared by both background loads; set on the worker thread, shown and cleared on the UI
-    ''' thread.
+    ''' Used by the list load (msg_error_det by the detail load); set on the worker thread, shown
+    ''' and cleared on the UI thread.
     ''' </summary>
     Dim msg_error As String
+    Dim msg_error_det As String
     Dim Liq As New Liquidaciones_BL
 
 #Region "Método Heredado"
@@ -80,7 +81,9 @@ Public Class LiquidacionConsignacion
         Dim strArchivo As String
 
         ' Obtenemos el nombre del archivo temporal 
-        strArchivo = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim strTemporal As String = My.Computer.FileSystem.GetTempFileName.ToString
+        strArchivo = strTemporal & "_datos.xls"
+        My.Computer.FileSystem.DeleteFile(strTemporal)
 
         '' Exportamos los datos del Grid a Excel
         Me.gvDetalle.ExportToXls(strArchivo)
@@ -98,8 +101,9 @@ Public Class LiquidacionConsignacion
 #Region "Método del Programador"
 
     Sub actualizar()
+        ' A call while a list load is still running is ignored.
+        If hiloDatos.IsBusy Then Return
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always ' Activar la barra de Progreso
-        ' RunWorkerAsync throws if a load is still running; only nuevo wraps this call in a Try.
         hiloDatos.RunWorkerAsync()
         ' Se llamara al método actualizar_fin() cuando se complete el hilo
     End Sub
@@ -207,7 +211,7 @@ Public Class LiquidacionConsignacion
         Try
             TBDet = Liq.listarLiquidacionesDetalles(Me.gvPrincipal.GetFocusedRowCellValue("IDLIQUIDACION"))
         Catch ex As Exception
-            msg_error = ex.Message
+            msg_error_det = ex.Message
         End Try
     End Sub
 
@@ -216,9 +220,9 @@ Public Class LiquidacionConsignacion
         ' Unlocked before the error check so a failed load still frees the list.
         Me.gcPrincipal.Enabled = True
 
-        If msg_error <> "" Then
-            Me.AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
-            msg_error = ""
+        If msg_error_det <> "" Then
+            Me.AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error_det, My.Resources.problema)
+            msg_error_det = ""
             Return
         End If
 
