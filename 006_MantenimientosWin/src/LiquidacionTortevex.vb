@@ -152,7 +152,7 @@ Public Class LiquidacionTortevex
         Msje_Error = ""
         Try
 
-            TB = BLConsignaciones.traerConsignaciones(deFechaInicio.EditValue, deFechaFin.EditValue)
+            TB = BLConsignaciones.traerConsignaciones(fechaIni, fechaFin)
 
         Catch ex As Exception
             Msje_Error = ex.Message
