@@ -21,6 +21,10 @@ Public Class LiquidacionTortevexEdit
     ''' Tax rate as a percentage, set by facturacion from the emission date.
     ''' </summary>
     Dim igv As Decimal
+    ''' <summary>
+    ''' Set by facturacion when the document header dialog was confirmed.
+    ''' </summary>
+    Dim cabeceraConfirmada As Boolean
 
 
     Private _padre As LiquidacionTortevex
@@ -112,10 +116,13 @@ Public Class LiquidacionTortevexEdit
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema.", msg_error, My.Resources.problema)
             msg_error = ""
+            beProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            gcVentas.DataSource = TB
+            gvVentas.BestFitColumns()
         Else
 
             AlertControl1.Show(Me, "Éxito", "Busqueda de códigos terminada.", msg_error, My.Resources.accept)
-            ' Only the success path hides the progress bar and binds the grid.
+            ' Both paths hide the progress bar and bind the grid.
             beProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             gcVentas.DataSource = TB
             gvVentas.BestFitColumns()
@@ -171,6 +178,9 @@ Public Class LiquidacionTortevexEdit
 
                 If formResp.Respuesta Then
                     facturacion()
+                    If Not cabeceraConfirmada Then
+                        Exit Sub
+                    End If
 
                     '----------------- Facturar ---------------
                     Dim be_voucher As New Voucher_BE
@@ -326,6 +336,7 @@ Public Class LiquidacionTortevexEdit
 
         cabecera.ShowDialog()
 
+        cabeceraConfirmada = (cabecera.Tag = 1)
         If cabecera.Tag = 1 Then
 
             '''''''''' guardar data cabecera
@@ -469,7 +480,7 @@ Public Class LiquidacionTortevexEdit
             Dim agrego As Boolean = False
 
             Dim precio_unitario_calc As Decimal
-            Dim cantidad As Integer
+            Dim cantidad As Decimal
 
             For Each row2 As DataRow In TB.Rows
 
@@ -477,9 +488,9 @@ Public Class LiquidacionTortevexEdit
                 precio_unitario_calc = CDec(row2("valor_venta"))
 
 
-                ' CInt truncates the fractional quantity kept in TB. The invoice line can then
-                ' differ from the grid and from the stock movement, which keeps four decimals.
-                cantidad = CInt(row2("cantidad"))
+                ' The fractional quantity kept in TB is used as is, so the invoice line matches
+                ' the grid and the stock movement.
+                cantidad = CDec(row2("cantidad"))
                 Dim det As New Documento_Transaccion_BE.DetalleBE
                 secuencia = secuencia + 1
 
@@ -488,9 +499,8 @@ Public Class LiquidacionTortevexEdit
 
                 det.Cantidad = cantidad
                 ' The unit price is derived from the line total, for example valor_venta 90 with
-                ' cantidad 3 gives 30. A cantidad that CInt rounds to 0 (such as 0.4) makes this
-                ' division throw. CInt uses banker's rounding, so 2.5 becomes 2.
-                det.Precio_Unitario = precio_unitario_calc / cantidad
+                ' cantidad 3 gives 30. A cantidad of 0 gives a unit price of 0.
+                det.Precio_Unitario = If(cantidad = 0, 0D, precio_unitario_calc / cantidad)
 
                 det.Porc_Descuento = 0
                 det.Codigo_UniMed = "01"
@@ -570,7 +580,7 @@ Public Class LiquidacionTortevexEdit
         Dim det As ConsignacionTortevex_BE.DetalleBE
         Dim Detalles As New List(Of ConsignacionTortevex_BE.DetalleBE)
         For Each row As DataRow In TB.Rows
-            Dim idlocal As Integer
+            Dim idlocal As Integer = 0
             det = New ConsignacionTortevex_BE.DetalleBE
             det.FECHA = row("fecha")
             det.SUCURSAL_TORTEVEX = row("sucursal_tortevex")
@@ -590,8 +600,7 @@ Public Class LiquidacionTortevexEdit
             det.VENDEDOR_TORTEVEX = row("vendedor_tortevex")
             Dim f_filtrolocal As DataRow()
             ' If several locations share the code, the last match wins. If none match, idlocal
-            ' keeps the previous row's value, because VB does not reset a local declared without
-            ' an initializer inside a loop. On the first row it stays 0.
+            ' stays 0, because it is initialized on every row.
             f_filtrolocal = TBLocales.Select("codigo='" & row("sucursal_tortevex") & "'")
             For Each f_row As DataRow In f_filtrolocal
                 idlocal = f_row("idlocal")
