@@ -5,6 +5,7 @@ Public Class Liquidaciones
     ''' </summary>
     Dim TB As New DataTable
     Dim msg_error As String
+    Dim fechaInicio, fechaFin As Object
     Dim BL As New TelviZo.BusinessLogic.Liquidaciones_BL
     Public Sub inicio()
         ' Default range runs from day 1 of the current month to today, for example days 1 to 15
@@ -99,6 +100,8 @@ Public Class Liquidaciones
     Public Sub actualizar()
         Me.beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         bloqueaBotones(False)
+        fechaInicio = Me.deFechaInicio.EditValue
+        fechaFin = Me.deFechaFin.EditValue
         ' RunWorkerAsync throws if the worker is still busy, so the buttons are locked first and
         ' are unlocked only in actualizar_fin.
         hiloDatos.RunWorkerAsync()
@@ -132,7 +135,7 @@ Public Class Liquidaciones
         Try
             ' Runs on the worker thread, so it must not touch controls. A failure is kept in
             ' msg_error for actualizar_fin to show on the UI thread.
-            TB = BL.traerTodos(Nothing, Nothing)
+            TB = BL.traerTodos(fechaInicio, fechaFin)
         Catch ex As Exception
             msg_error = ex.Message
         End Try

@@ -58,7 +58,7 @@ Public Class PantallasBTests
         End Using
     End Sub
 
-    ''' <summary>Liquidaciones' Nuevo then Editar: the period is saved, numbered, and read back for editing.</summary>
+    ''' <summary>Liquidaciones' Nuevo then Editar: the period is saved, numbered, and read back for editing; the list shows it for the dates of its month only.</summary>
     <Fact>
     Public Sub LiquidacionesEditGrabaYLuegoEditaElPeriodo()
         Dim id As Integer
@@ -83,6 +83,17 @@ Public Class PantallasBTests
                 Assert.Equal("1", pantalla.Tag)
             End Using
             Assert.Equal("LIQ MAYO", Ejecutar("SELECT descripcion FROM liquidacion_consignacion WHERE idliquidacion = @id", "@id", id))
+            Using lista As New Liquidaciones
+                lista.Show()
+                Terminado(Ctl(lista, "hiloDatos"))
+                For Each mes In {5, 6}
+                    Ctl(lista, "deFechaInicio").EditValue = New Date(2001, mes, 1)
+                    Ctl(lista, "deFechaFin").EditValue = New Date(2001, mes, 30)
+                    lista.actualizar()
+                    Terminado(Ctl(lista, "hiloDatos"))
+                    Assert.Equal(mes = 5, DirectCast(Ctl(lista, "gcPrincipal").DataSource, DataTable).Select("idliquidacion = " & id).Length = 1)
+                Next
+            End Using
         Finally
             Ejecutar("DELETE FROM liquidacion_consignacion WHERE idliquidacion = @id", "@id", id)
         End Try
