@@ -121,6 +121,8 @@ Partial Public Class LiquidacionesTalratro
                         ' The button is disabled only after a successful approval, so this screen
                         ' cannot send a second approval for the same order.
                         btnAprobar.Enabled = False
+                    Else
+                        AlertControl1.Show(Me, "Error", "No se aprobó la OD N° : " + cboOrdenDistribucion.Descripcion + " ", , My.Resources.problema)
                     End If
                 End If
             End If
