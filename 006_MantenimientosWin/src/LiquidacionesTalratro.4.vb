@@ -130,11 +130,11 @@ Partial Public Class LiquidacionesTalratro
 
                             Else 'DEBIDO A QUE EL UNIDAD MEDIDA "BOTELLAS" NO TIENE PRESENTACIONES
 
-                                drp_reporte("cajas_contado") = drp_reporte("cantidad_contado")
+                                drp_reporte("cajas_contado") = dr("cantidad_contado")
                                 drp_reporte("botellas_contado") = 0
-                                drp_reporte("cajas_credito") = drp_reporte("cantidad_credito")
+                                drp_reporte("cajas_credito") = dr("cantidad_credito")
                                 drp_reporte("botellas_credito") = 0
-                                drp_reporte("cajas_promocion") = drp_reporte("cantidad_promocion")
+                                drp_reporte("cajas_promocion") = dr("cantidad_promocion")
                                 drp_reporte("botellas_promocion") = 0
 
                             End If
@@ -170,7 +170,7 @@ Partial Public Class LiquidacionesTalratro
 
                             Else
 
-                                global_total_liquidada_cajas = drp_reporte("cajas")
+                                global_total_liquidada_cajas = total_liquidado_Cajas
 
                             End If
 
@@ -208,7 +208,7 @@ Partial Public Class LiquidacionesTalratro
 
                             Else
 
-                                drp_reporte("cajas") = total_liquidado_Cajas
+                                drp_reporte("cajas") = global_total_liquidada_cajas
                                 drp_reporte("botellas") = 0
 
                             End If
@@ -292,11 +292,11 @@ Partial Public Class LiquidacionesTalratro
                                 End If
                             Else 'DEBIDO A QUE EL UNIDAD MEDIDA "BOTELLAS" NO TIENE PRESENTACIONES
 
-                                drp_reporte("cajas_contado") = drp_reporte("cantidad_contado")
+                                drp_reporte("cajas_contado") = dr("cantidad_contado")
                                 drp_reporte("botellas_contado") = 0
-                                drp_reporte("cajas_credito") = drp_reporte("cantidad_credito")
+                                drp_reporte("cajas_credito") = dr("cantidad_credito")
                                 drp_reporte("botellas_credito") = 0
-                                drp_reporte("cajas_promocion") = drp_reporte("cantidad_promocion")
+                                drp_reporte("cajas_promocion") = dr("cantidad_promocion")
                                 drp_reporte("botellas_promocion") = 0
 
                             End If
@@ -317,6 +317,7 @@ Partial Public Class LiquidacionesTalratro
                         objRptLiquidacionReparto.ShowPreview()
                     End If
                 End If
+                frmimprepar.Dispose()
             Else
 
                 TBLIQ = OrdenDistribucion_BL.liquidacionVentaPrint(cboOrdenDistribucion.Codigo, reparto)
@@ -380,7 +381,7 @@ Partial Public Class LiquidacionesTalratro
                         End If
                     Else
 
-                        drp_reporte("cajas") = drp_reporte("cantidad")
+                        drp_reporte("cajas") = dr("cantidad")
                         drp_reporte("botellas") = 0
 
                     End If
