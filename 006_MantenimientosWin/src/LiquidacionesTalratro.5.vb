@@ -155,8 +155,8 @@ Partial Public Class LiquidacionesTalratro
                     row.Item(("acuenta")) = gvCobranza.GetFocusedRowCellValue("acuenta")
                 Next
 
-                If GridView1.GetFocusedRowCellValue("documento_referencia") = "" Then
-                    For Each dr As DataRow In TBCobranza.Rows
+                If gvCobranza.GetFocusedRowCellValue("documento_referencia") = "" Then
+                    For Each dr As DataRow In Rows
                         If dr.Item("documento_referencia") <> "" Then
                             Dim RowsRef() As DataRow = TBCobranza.Select("iddocumento=" & gvCobranza.GetFocusedRowCellValue("iddocumento"))
                             For it = 0 To RowsRef.Length - 1
