@@ -206,8 +206,8 @@ Partial Public Class LiquidacionesTalratro
                     detalleVoucher.Codigo_Moneda = BEVou.Codigo_Moneda
                     detalleVoucher.Moneda = BEVou.Moneda
                     ' VTotalSoles equals importe_pagado here. With 118.00 paid and 18.00 tax, the
-                    ' debit is 118.00 and the credits are 18.00 and 118.00.
-                    detalleVoucher.Importe_Soles = VTotalSoles
+                    ' debit is 118.00 and the credits are 18.00 and 100.00.
+                    detalleVoucher.Importe_Soles = VTotalSoles - importe_igv
                     detalleVoucher.Importe_Dolares = 0
                     detallesVoucher.Add(detalleVoucher)
 
@@ -220,8 +220,9 @@ Partial Public Class LiquidacionesTalratro
             BEVou.Detalles = detallesVoucher
 
         Catch ex As Exception
-            ' An exception shows this alert but leaves Res unchanged.
+            ' An exception shows this alert and sets Res to False.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, CType(My.Resources.problema, Image))
+            Res = False
 
         End Try
 
