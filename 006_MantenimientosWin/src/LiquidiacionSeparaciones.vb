@@ -10,6 +10,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 ''' </summary>
 Public Class LiquidiacionSeparaciones
     Dim TBDet As New DataTable
+    Dim TBCargado As DataTable
     Dim BL As New Separaciones_BL
     Dim mensaje_error As String
     Dim BEMovInverso As New Kardex_BE
@@ -41,7 +42,7 @@ Public Class LiquidiacionSeparaciones
         Try
             ' This runs on the worker thread. Errors only set mensaje_error, which hilo_fin
             ' reports on the UI thread.
-            TBDet = BL.traerDetalleSeparacionesPorResponsable(cboResponsables.Codigo, cbAlmacen.EditValue)
+            Dim TBDet As DataTable = BL.traerDetalleSeparacionesPorResponsable(cboResponsables.Codigo, cbAlmacen.EditValue)
             ' These three columns are added here, not by the query, and are filled by the user in
             ' the grid.
             TBDet.Columns.Add("ok", GetType(Boolean))
@@ -64,6 +65,7 @@ Public Class LiquidiacionSeparaciones
                 TBDet.Rows.Remove(row)
             Next
             TBDet.AcceptChanges()
+            TBCargado = TBDet
         Catch ex As Exception
             mensaje_error = ex.Message
         End Try
@@ -82,6 +84,7 @@ Public Class LiquidiacionSeparaciones
             BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         Else
             BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            TBDet = TBCargado
             Me.GridControl1.DataSource = TBDet
             GridView1.BestFitColumns()
             colOP.Width = 100
@@ -248,6 +251,7 @@ Public Class LiquidiacionSeparaciones
                 Dim cantidad_atendida As Decimal = GridView1.GetFocusedRowCellValue("cantidad_atendida")
                 Dim Cantidad_Por_Atender As Decimal = GridView1.GetFocusedRowCellValue("por_atender")
                 Dim Ahora As Decimal = GridView1.GetFocusedRowCellValue("atender_ahora")
+                Dim Anterior As Decimal = GridView1.GetFocusedDataRow().Item("atender_ahora", DataRowVersion.Original)
                 ' This rejects input when already served plus this entry exceeds the separated
                 ' quantity. For example, cantidad 10, cantidad_atendida 6 and an entry of 5 gives
                 ' 11 > 10, so it is rejected and the row is unticked.
@@ -257,13 +261,14 @@ Public Class LiquidiacionSeparaciones
                     Dim foundRows() As DataRow = TBDet.Select(filter)
                     For i = 0 To foundRows.Length - 1
                         Dim row As DataRow = foundRows(i)
+                        row("por_atender") = Cantidad_Por_Atender + Anterior
                         row("atender_ahora") = 0.0
                         row("ok") = False
                     Next
                 Else
                     ' For example, por_atender 4 with atender_ahora 3 leaves 1. The result is
                     ' written to every row with the same idseparacion and codigo_producto.
-                    Cantidad_Por_Atender = Cantidad_Por_Atender - Ahora
+                    Cantidad_Por_Atender = Cantidad_Por_Atender + Anterior - Ahora
                     Dim filter As String = "idseparacion='" & GridView1.GetFocusedRowCellValue("idseparacion") & "' and codigo_producto='" & GridView1.GetFocusedRowCellValue("codigo_producto") & "'"
                     Dim foundRows() As DataRow = TBDet.Select(filter)
                     For i = 0 To foundRows.Length - 1
@@ -469,7 +474,7 @@ Public Class LiquidiacionSeparaciones
                         If msgConf.Respuesta Then
                             frmParte = New ParteEdit()
                             frmParte.IdRegistro = idkardex
-                            frmParte.Codigo_Documento = "005"
+                            frmParte.Codigo_Documento = tipo
                             frmParte.Tag = "GUIA-REMISION-" & idkardex
                             frmParte.MdiParent = Me.MdiParent
                             frmParte.Show()
@@ -653,9 +658,9 @@ Public Class LiquidiacionSeparaciones
             Cantidad_Atender = row("atender_ahora")
             detBE.Secuencia = sec
             detBE.Codigo_Producto = row("codigo_producto")
-            ' This rounds to four decimals, while generaSalida uses five. So 1.234567 gives 1.2346
-            ' here and 1.23457 on the exit line.
-            detBE.Cantidad = Format(Cantidad_Atender, "n4")
+            ' This rounds to five decimals, as generaSalida does. So 1.234567 gives 1.23457
+            ' here and on the exit line.
+            detBE.Cantidad = Format(Cantidad_Atender, "n5")
             detBE.Precio_Unitario = 0
             detBE.Valor_manual = "N"
             ' Codigo_Moneda is set to "01" just above, so the costs on these entry lines come out

@@ -144,7 +144,8 @@ Public Class PantallasDistribucionTests
         End Try
     End Sub
 
-    ''' <summary>Liquidación Separaciones (116), Actualizar: the responsible's separation in the warehouse is listed with its line still to dispatch.</summary>
+    ''' <summary>Liquidación Separaciones (116), Actualizar: the responsible's separation in the warehouse is listed with its line still to dispatch;
+    ''' Atender ahora 1, typed again as 1, leaves 1 of the 2 to dispatch (the new entry replaces the last one).</summary>
     <Fact>
     Public Sub Liquidacion_de_separaciones_lista_la_separacion_del_responsable()
         Dim id = New Separaciones_BL().nuevo(New Separaciones_BE With {.IDALMACEN = 2, .Responsable = "3", .GLOSA = "LIQ SEPARACION", .Detalles = New List(Of Separaciones_BE.DetallesBE) From {
@@ -157,6 +158,11 @@ Public Class PantallasDistribucionTests
             Terminado(Ctl(pantalla, "BackgroundWorker1"))
             Dim fila = DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("idseparacion = " & id).Single()
             Assert.Equal(2D, CDec(fila("por_atender")))
+            Dim vista = Ctl(pantalla, "GridView1")
+            vista.FocusedRowHandle = vista.GetRowHandle(fila.Table.Rows.IndexOf(fila))
+            vista.SetFocusedRowCellValue("atender_ahora", 1D)
+            vista.SetFocusedRowCellValue("atender_ahora", 1D)
+            Assert.Equal(1D, CDec(fila("por_atender")))
         End Using
     End Sub
 
