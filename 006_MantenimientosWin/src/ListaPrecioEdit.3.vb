@@ -80,11 +80,11 @@ Partial Public Class ListaPrecioEdit
     End Sub
 
     Private Sub BackgroundWorker2_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
-
+        Sincronizar_Inicio()
     End Sub
 
     Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
-
+        Fin()
     End Sub
 
     Private Sub BackgroundWorker4_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker4.DoWork
@@ -102,28 +102,28 @@ Partial Public Class ListaPrecioEdit
     Private Sub GridView2_CellValueChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles gvGenericos.CellValueChanged
         ' Val turns an empty or non-numeric secuencia into 0, so such rows get no recalculated
         ' prices.
-        If Val(gvProductos.GetFocusedRowCellValue("secuencia")) > 0 Then
+        If Val(gvGenericos.GetFocusedRowCellValue("secuencia")) > 0 Then
             If e.Column.FieldName = "precio_publico" Or e.Column.FieldName = "porc_descuento_publico" Or e.Column.FieldName = "flag_precio_oferta" Or e.Column.FieldName = "precio_oferta" _
             Or e.Column.FieldName = "precio_unitario" Or e.Column.FieldName = "porc_descuento" Or e.Column.FieldName = "flag_oferta_distribuidor" Or e.Column.FieldName = "precio_oferta_distribuidor" Then
                 ' When the offer flag is "S", the offer price replaces the discounted price,
                 ' whatever the discount percentage holds.
-                If gvProductos.GetFocusedRowCellValue("flag_precio_oferta") = "S" Then
-                    gvProductos.SetFocusedRowCellValue("precio_pub", gvProductos.GetFocusedRowCellValue("precio_oferta"))
+                If gvGenericos.GetFocusedRowCellValue("flag_precio_oferta") = "S" Then
+                    gvGenericos.SetFocusedRowCellValue("precio_pub", gvGenericos.GetFocusedRowCellValue("precio_oferta"))
                 Else
                     ' With no offer, the public price is the list price less its discount
                     ' percentage. For example, 100 with 15 gives 100 - 15 = 85.
-                    gvProductos.SetFocusedRowCellValue("precio_pub", gvProductos.GetFocusedRowCellValue("precio_publico") - (gvProductos.GetFocusedRowCellValue("precio_publico") * (gvProductos.GetFocusedRowCellValue("porc_descuento_publico") / 100)))
+                    gvGenericos.SetFocusedRowCellValue("precio_pub", gvGenericos.GetFocusedRowCellValue("precio_publico") - (gvGenericos.GetFocusedRowCellValue("precio_publico") * (gvGenericos.GetFocusedRowCellValue("porc_descuento_publico") / 100)))
                 End If
-                If gvProductos.GetFocusedRowCellValue("flag_oferta_distribuidor") = "S" Then
-                    gvProductos.SetFocusedRowCellValue("precio_dist", gvProductos.GetFocusedRowCellValue("precio_oferta_distribuidor"))
+                If gvGenericos.GetFocusedRowCellValue("flag_oferta_distribuidor") = "S" Then
+                    gvGenericos.SetFocusedRowCellValue("precio_dist", gvGenericos.GetFocusedRowCellValue("precio_oferta_distribuidor"))
                 Else
                     ' The distributor price works the same way from precio_unitario and
                     ' porc_descuento. For example, 80 with 10 gives 72.
-                    gvProductos.SetFocusedRowCellValue("precio_dist", gvProductos.GetFocusedRowCellValue("precio_unitario") - (gvProductos.GetFocusedRowCellValue("precio_unitario") * (gvProductos.GetFocusedRowCellValue("porc_descuento") / 100)))
+                    gvGenericos.SetFocusedRowCellValue("precio_dist", gvGenericos.GetFocusedRowCellValue("precio_unitario") - (gvGenericos.GetFocusedRowCellValue("precio_unitario") * (gvGenericos.GetFocusedRowCellValue("porc_descuento") / 100)))
                 End If
             End If
         End If
-        gvProductos.BestFitColumns()
+        gvGenericos.BestFitColumns()
     End Sub
 
     Private Sub GridView1_CellValueChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles gvProductos.CellValueChanged
@@ -287,10 +287,13 @@ Partial Public Class ListaPrecioEdit
         btnListar.Enabled = False
 
         'Cargar Filtros Adicionales
-        If rgFlag.Visible = False Then Exit Sub
-        If rgFlag.SelectedIndex = 0 Then           'Solo Vigentes
-
-        ElseIf rgFlag.SelectedIndex = 1 Then       'Solo Generar Nuevos Productos
+        If rgFlag.Visible = False Then
+            BackgroundWorker1.RunWorkerAsync()
+            Exit Sub
+        End If
+        If rgFlag.SelectedIndex = 0 Then           'Listar los Productos - Genericos: Generar Nuevos Productos
+            BackgroundWorker2.RunWorkerAsync()
+        ElseIf rgFlag.SelectedIndex = 1 Then       'Listar detalles guardados
             BackgroundWorker1.RunWorkerAsync()
         End If
     End Sub
