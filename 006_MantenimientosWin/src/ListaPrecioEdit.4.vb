@@ -189,7 +189,7 @@ Partial Public Class ListaPrecioEdit
     End Sub
 
     Sub producto()
-        Dim Selecciona As New ProductosListaPrecios
+        Using Selecciona As New ProductosListaPrecios
         Selecciona.TBListaActual = TB_Prod
         Selecciona.ShowDialog()
 
@@ -251,6 +251,7 @@ Partial Public Class ListaPrecioEdit
             Next
             TBDet.AcceptChanges()
         End If
+        End Using
     End Sub
 
 #End Region
