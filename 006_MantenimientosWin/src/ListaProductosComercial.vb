@@ -366,7 +366,7 @@ Public Class ListaProductosComercial
             ' than once in TBExcel, the last row's quantity wins.
             If Not IsNothing(TBExcel) AndAlso TBExcel.Rows.Count > 0 Then
                 For Each fila As DataRow In TB.Rows
-                    Dim fila_stock() As DataRow = TBExcel.Select("codigo_producto='" & fila.Item("codigo_producto") & "'")
+                    Dim fila_stock() As DataRow = TBExcel.Select("codigo_producto='" & Replace(fila.Item("codigo_producto").ToString(), "'", "''") & "'")
                     For Each bille As DataRow In fila_stock
                         fila.Item("cantidad") = bille.Item("cantidad")
                         fila.Item("ok") = True
@@ -437,7 +437,7 @@ Public Class ListaProductosComercial
                     End If
 
                     ' For almacen 18 a missing or zero price is accepted.
-                    If fila.Item("precio") <= 0.0 And idalmacen <> 18 Then
+                    If idalmacen <> 18 AndAlso fila.Item("precio") <= 0.0 Then
                         AlertControl1.Show(Me, "Proceso denegado", "El código: " & fila.Item("codigo_producto") & " no tiene precio.", "", My.Resources.problema)
                         Exit Sub
                     End If
