@@ -50,26 +50,29 @@ Public Class LugarEntrega
     End Sub
 
     ''' <summary>
-    ''' This has no Try, so an exception from the confirmation dialog or from eliminar is not turned
-    ''' into an alert here.
+    ''' An exception from the confirmation dialog or from eliminar is turned into an alert here.
     ''' </summary>
     Sub eliminar()
-        If GridView1.GetFocusedRowCellValue("idLugarEntrega") <> 0 Then
-            Dim M As New Mensaje_Confirmacion
-            M.Titulo = "Lugar de entrega"
-            M.Mensaje = "¿Esta seguro de eliminar el registro seleccionado?"
-            M.ShowDialog()
-            If M.Respuesta Then
-                ' The id is read again after the modal dialog closes, so it is still the focused
-                ' row's id.
-                If TelviZo.BusinessLogic.LugarEntrega_BL.eliminar(GridView1.GetFocusedRowCellValue("idLugarEntrega")) Then
-                    AlertControl1.Show(Me, "Éxito", "Se elimino el registro.", "", My.Resources.accept)
-                    actualizar()
+        Try
+            If GridView1.GetFocusedRowCellValue("idLugarEntrega") <> 0 Then
+                Dim M As New Mensaje_Confirmacion
+                M.Titulo = "Lugar de entrega"
+                M.Mensaje = "¿Esta seguro de eliminar el registro seleccionado?"
+                M.ShowDialog()
+                If M.Respuesta Then
+                    ' The id is read again after the modal dialog closes, so it is still the focused
+                    ' row's id.
+                    If TelviZo.BusinessLogic.LugarEntrega_BL.eliminar(GridView1.GetFocusedRowCellValue("idLugarEntrega")) Then
+                        AlertControl1.Show(Me, "Éxito", "Se elimino el registro.", "", My.Resources.accept)
+                        actualizar()
+                    End If
                 End If
+            Else
+                AlertControl1.Show(Me, "Denegado", "Debe seleccionar un registro.", "", My.Resources.problema)
             End If
-        Else
-            AlertControl1.Show(Me, "Denegado", "Debe seleccionar un registro.", "", My.Resources.problema)
-        End If
+        Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        End Try
     End Sub
 
     Private Sub btnNuevo_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNuevo.ItemClick
@@ -121,6 +124,7 @@ Public Class LugarEntrega
     ''' Double-clicking the grid runs the same edit path as btnEditar.
     ''' </summary>
     Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs) Handles GridControl1.DoubleClick
+        If btnEditar.Visibility <> DevExpress.XtraBars.BarItemVisibility.Always Then Return
         editar()
     End Sub
 
