@@ -69,6 +69,14 @@ Partial Public Class MaestroRepo
                 MarcarTiendas(iditem_temporada, codigo_marca)
             End If
         Catch ex As Exception
+            btnClonarTienda.Enabled = False
+            btnMarcarTodasLineas.Enabled = False
+            txtOUTL.Enabled = False
+            txtSafe.Enabled = False
+            gcTienda.Enabled = False
+            gcCategorias.Enabled = False
+            gcLineas.Enabled = False
+            XtraMessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
