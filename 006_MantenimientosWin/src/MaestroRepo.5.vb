@@ -63,14 +63,14 @@ Partial Public Class MaestroRepo
 
 
         If Not rLinea Is Nothing Then
+            ok = False
 
             For Each row As DataRow In TBLineas.Select("IDCATEGORIA=" & pIdCategoria)
                 row("ok") = False
                 row("safety_stock") = DBNull.Value
                 row("outline_max_linea") = DBNull.Value
-                ' ok is reset for every line row, so after the loop it reflects only the last line
-                ' of the category, and that alone decides the button caption below.
-                ok = False
+                ' ok becomes True once any line of the category matches, and that decides the
+                ' button caption below.
 
                 For Each r As DataRow In rrr
                     If r("idlinea") = row("idlinea") Then
@@ -96,9 +96,9 @@ Partial Public Class MaestroRepo
 
         gcLineas.DataSource = TBLineas
 
-        ' This tests the field set by MarcarCategoria, not pIdCategoria. When that field is 0 (no
-        ' ticked category), the grid falls back to showing category 1.
-        If idcategoria <> "0" Then
+        ' This tests pIdCategoria. When it is 0 (no ticked category), the grid falls back to
+        ' showing category 1.
+        If pIdCategoria <> "0" Then
             gvLineas.ActiveFilterString = "[IDCATEGORIA] = " & pIdCategoria
         Else
             gvLineas.ActiveFilterString = "[IDCATEGORIA] = 1 "
@@ -366,7 +366,7 @@ Partial Public Class MaestroRepo
 #End Region
 
     Private Sub gvTemporadas_RowCellClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellClickEventArgs) Handles gvTemporadas.RowCellClick
-        If Not IsNothing(e.RowHandle) Then
+        If Not IsNothing(gvTemporadas.GetRow(e.RowHandle)) Then
             Dim row = gvTemporadas.GetRow(e.RowHandle)
             If row("ok") = "True" Then
                 gcMarcas.Enabled = True
@@ -384,7 +384,7 @@ Partial Public Class MaestroRepo
     End Sub
 
     Private Sub gvMarcas_RowCellClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellClickEventArgs) Handles gvMarcas.RowCellClick
-        If Not IsNothing(e.RowHandle) Then
+        If Not IsNothing(gvMarcas.GetRow(e.RowHandle)) Then
             codigo_marca = gvMarcas.GetRow(e.RowHandle)("codigo_marca")
             MarcarTiendas(iditem_temporada, gvMarcas.GetRow(e.RowHandle)("codigo_marca"))
 
@@ -427,14 +427,14 @@ Partial Public Class MaestroRepo
 
 
             End If
-        Catch
-
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message)
         End Try
 
     End Sub
 
     Private Sub gvCategorias_RowCellClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellClickEventArgs) Handles gvCategorias.RowCellClick
-        If Not IsNothing(e.RowHandle) Then
+        If Not IsNothing(gvCategorias.GetRow(e.RowHandle)) Then
             ' Lines are reloaded for the clicked category before the grid and inputs are enabled.
             MarcarLineas(iditem_temporada, codigo_marca, idlocal, gvCategorias.GetRow(e.RowHandle)("idcategoria"))
 
@@ -455,7 +455,7 @@ Partial Public Class MaestroRepo
     End Sub
 
     Private Sub gvLineas_RowCellClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellClickEventArgs) Handles gvLineas.RowCellClick
-        If Not IsNothing(e.RowHandle) Then
+        If Not IsNothing(gvLineas.GetRow(e.RowHandle)) Then
             Dim row = gvLineas.GetRow(e.RowHandle)
             If row("ok") = "True" Then
 
