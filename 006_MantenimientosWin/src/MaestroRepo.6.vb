@@ -183,6 +183,8 @@ Partial Public Class MaestroRepo
 
         End If
 
+        FormClonarTiendaRepo.Dispose()
+
     End Sub
 
     Private Sub MarcarGrillas(iditem_temporada As Integer, codigo_marca_producto As Integer)
