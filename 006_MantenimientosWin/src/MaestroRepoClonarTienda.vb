@@ -72,7 +72,7 @@ Public Class MaestroRepoClonarTienda
             rpta = True
         End If
 
-        If dtd.Select("ok = True").Count = 0 Then
+        If dtd.Select("ok = True and CODIGO_MARCA =" & codigo_marca_producto).Count = 0 Then
             AlertControl1.Show(Me, "Denegado", "Debe seleccionar al menos una Tienda de la lista.", "", My.Resources.problema)
 
             rpta = True
@@ -97,16 +97,17 @@ Public Class MaestroRepoClonarTienda
             preparar()
 
 
-            ' The source store is added as a ticked row to the same table passed to ClonarTienda.
+            ' The source store is added as a ticked row to a brand-filtered copy passed to ClonarTienda.
             ' Its CODIGO_MARCA is left unset.
-            Dim dx As DataRow = dtd.NewRow
+            Dim tbClon As DataTable = dtd.DefaultView.ToTable()
+            Dim dx As DataRow = tbClon.NewRow
             dx.Item("IDLOCAL") = cbTienda.EditValue
             dx.Item("LOCAL") = cbTienda.Text
             dx.Item("ok") = True
-            dtd.Rows.Add(dx)
-            dtd.AcceptChanges()
+            tbClon.Rows.Add(dx)
+            tbClon.AcceptChanges()
 
-            BL.ClonarTienda(dtd, TBCategorias, TBLineas, iditem_temporada, codigo_marca_producto)
+            BL.ClonarTienda(tbClon, TBCategorias, TBLineas, iditem_temporada, codigo_marca_producto)
 
             ' Set only when ClonarTienda returns without throwing.
             Tag = 1
@@ -149,14 +150,14 @@ Public Class MaestroRepoClonarTienda
         If btnMarcarTodasTiendas.Text = "Marcar Todos" Then
             btnMarcarTodasTiendas.Text = "Desmarcar Todos"
 
-            ' This covers every row, including those hidden by the brand filter.
-            For Each x In dtd.Rows
+            ' This covers only the rows of the current brand.
+            For Each x In dtd.Select("CODIGO_MARCA =" & codigo_marca_producto)
                 x("ok") = True
             Next
         Else
             btnMarcarTodasTiendas.Text = "Marcar Todos"
 
-            For Each x In dtd.Rows
+            For Each x In dtd.Select("CODIGO_MARCA =" & codigo_marca_producto)
                 x("ok") = False
             Next
 

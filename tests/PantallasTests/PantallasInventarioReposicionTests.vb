@@ -471,4 +471,26 @@ Public Class PantallasInventarioReposicionTests
         Call New Despachos_BL().eliminar(despacho.Codigo_despacho)
     End Sub
 
+    ''' <summary>MaestroRepo's Clonar Tienda gives the source store's set-up to the stores ticked for the brand, not to a store of another
+    ''' brand left ticked in MaestroRepo's store list.</summary>
+    <Fact>
+    Public Sub ClonarTiendaSoloLlegaALasTiendasDeLaMarca()
+        Dim t = 900000 + CInt(Now.Ticks Mod 99999)
+        Dim tiendas As New DataTable
+        tiendas.Columns.Add("IDLOCAL", GetType(Integer)) : tiendas.Columns.Add("LOCAL") : tiendas.Columns.Add("codigo_marca", GetType(Integer)) : tiendas.Columns.Add("ok", GetType(Boolean))
+        tiendas.Rows.Add(2, "ORIGEN", 1, True) : tiendas.Rows.Add(9001, "DESTINO", 1, False) : tiendas.Rows.Add(9002, "OTRA MARCA", 2, True)
+        Try
+            Using dialogo As New MaestroRepoClonarTienda With {.TBTiendaOrigen = tiendas.Copy(), .TBTiendaDestino = tiendas.Copy(), .iditem_temporada = t, .codigo_marca_producto = 1}
+                dialogo.Show()
+                Ctl(dialogo, "cbTienda").EditValue = 2
+                CType(Ctl(dialogo, "gcTienda").DataSource, DataTable).Select("IDLOCAL = 9001")(0)("ok") = True
+                dialogo.guardar()
+                Assert.Equal(1, dialogo.Tag)
+            End Using
+            Assert.Equal("2,9001", Ejecutar("SELECT string_agg(CAST(idlocal AS varchar), ',' ORDER BY idlocal) FROM reposicion_repo_local WHERE iditem_temporada = @t", "@t", t))
+        Finally
+            Ejecutar("DELETE FROM reposicion_repo_local WHERE iditem_temporada = @t", "@t", t)
+        End Try
+    End Sub
+
 End Class
