@@ -130,9 +130,14 @@ Public Class Man_Adjuntar
                 End If
 
                 Dim dr As DataRow = TB.NewRow
-                ' Numbering follows the current row count, so a table with 3 rows gives the new
-                ' entry secuencia 4.
-                dr("secuencia") = TB.Rows.Count + 1
+                ' Numbering follows the highest secuencia in the table, so a table whose highest is 3
+                ' gives the new entry secuencia 4.
+                Dim maxSec As Integer = 0
+                For Each fila As DataRow In TB.Rows
+                    Dim version As DataRowVersion = If(fila.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current)
+                    If Not IsDBNull(fila("secuencia", version)) AndAlso CInt(fila("secuencia", version)) > maxSec Then maxSec = CInt(fila("secuencia", version))
+                Next
+                dr("secuencia") = maxSec + 1
                 dr("archivo") = Ruta_Bytes(OpenFileDialog1.FileName)
                 dr("nombre_archivo") = System.IO.Path.GetFileName(OpenFileDialog1.FileName)
                 TB.Rows.Add(dr)
