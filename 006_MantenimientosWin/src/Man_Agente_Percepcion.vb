@@ -48,9 +48,11 @@ Public Class Man_Agente_Percepcion
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Importar_Inicio()
+        e.Cancel = BackgroundWorker1.CancellationPending
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled Then Exit Sub
         Importar_Fin()
     End Sub
 
@@ -89,6 +91,7 @@ Public Class Man_Agente_Percepcion
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
         Dim fichero As New StreamReader(OpenFileDialog1.FileName)
         Cadena = fichero.ReadToEnd()
+        fichero.Close()
         Str = Cadena.Split(vbCr)
         ' At least one carriage return is required. "cab\rdata" splits into 2 elements and is
         ' accepted; a file with no line break is rejected.
@@ -122,6 +125,7 @@ Public Class Man_Agente_Percepcion
                 End If
             Next
 
+            If BackgroundWorker1.CancellationPending Then Exit Sub
             Importado = Agente_Percepcion_BL.Nuevo(BE)
 
         Catch ex As Exception
