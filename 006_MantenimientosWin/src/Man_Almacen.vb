@@ -57,6 +57,13 @@ Public Class Man_Almacen
     ''' </summary>
     Sub Valida_Usuario()
         Try
+            ' This runs before the Select Case, so for modules 22 and 28 the permission result
+            ' below replaces btnEditar's visibility from the "usuario_id" app setting.
+            If (System.Configuration.ConfigurationManager.AppSettings("usuario_id") = "Q") Then
+                Me.btnEditar.Visibility = BarItemVisibility.Always
+            Else
+                Me.btnEditar.Visibility = BarItemVisibility.Never
+            End If
             Select Case Idmodulo
                 Case 22
                     Me.btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Man_Almacen, eTipoAcceso.FormatoImpresion), BarItemVisibility.Always, BarItemVisibility.Never)
@@ -69,13 +76,6 @@ Public Class Man_Almacen
                     Me.btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Man_Cargos, eTipoAcceso.Exportar), BarItemVisibility.Always, BarItemVisibility.Never)
                     Me.btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Man_Cargos, eTipoAcceso.Auditoria), BarItemVisibility.Always, BarItemVisibility.Never)
             End Select
-            ' This runs after the Select Case, so btnEditar's visibility comes only from the
-            ' "usuario_id" app setting and replaces the permission result above.
-            If (System.Configuration.ConfigurationManager.AppSettings("usuario_id") = "Q") Then
-                Me.btnEditar.Visibility = BarItemVisibility.Always
-            Else
-                Me.btnEditar.Visibility = BarItemVisibility.Never
-            End If
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
@@ -93,7 +93,7 @@ Public Class Man_Almacen
             ' id_color holds a packed ARGB integer.
             GridView2.FormatRules(0).Column.AppearanceCell.BackColor = System.Drawing.Color.FromArgb(dr(0).Item("id_color"))
             Dim dr1 As DataRow() = TB_Estados.Select("codigo_estado='02'")
-            GridView2.FormatRules(0).Column.AppearanceCell.BackColor = System.Drawing.Color.FromArgb(dr(0).Item("id_color"))
+            GridView2.FormatRules(1).RuleCast(Of DevExpress.XtraEditors.FormatConditionRuleValue)().Appearance.BackColor = System.Drawing.Color.FromArgb(dr1(0).Item("id_color"))
 
             ' The grid is loaded last, so the buttons are already filtered by permission when rows
             ' appear.
@@ -139,7 +139,9 @@ Public Class Man_Almacen
     Sub Exportar()
         ' The suffix makes the path end in .xls, so Process.Start opens it with the program
         ' registered for Excel files.
-        Dim Filename As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Almacenes.xls"
+        Dim TempName As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim Filename As String = TempName + "_Almacenes.xls"
+        My.Computer.FileSystem.DeleteFile(TempName)
         GridView2.ExportToXls(Filename)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(Filename)
