@@ -80,6 +80,7 @@ Public Class Man_Almacen_Doc
         Modulo.Id_Registro = 0
         Modulo.TBUbicacion_Almacen = TB
         Modulo.ShowDialog()
+        Modulo.Dispose()
         ' The list is reloaded after the dialog closes, whether or not anything was saved.
         Call Actualizar()
     End Sub
@@ -94,6 +95,7 @@ Public Class Man_Almacen_Doc
                 Modulo.Id_Registro = GridView2.GetFocusedRowCellValue("idubicacion_almacen")
                 Modulo.TBUbicacion_Almacen = TB
                 Modulo.ShowDialog()
+                Modulo.Dispose()
                 Call Actualizar()
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
@@ -104,7 +106,9 @@ Public Class Man_Almacen_Doc
         Dim archivo As String
         ' The appended suffix gives a new path ending in .xls, so Process.Start opens it with the
         ' program associated with that extension.
-        archivo = My.Computer.FileSystem.GetTempFileName & "_Ubicacion_Almacen.xls"
+        Dim temporal As String = My.Computer.FileSystem.GetTempFileName
+        archivo = temporal & "_Ubicacion_Almacen.xls"
+        My.Computer.FileSystem.DeleteFile(temporal)
         GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(archivo)
@@ -114,6 +118,7 @@ Public Class Man_Almacen_Doc
             Dim Modulo As New Ver_Auditoria
             Modulo.Id_Registro = GridView2.GetFocusedRowCellValue("idauditoria")
             Modulo.ShowDialog()
+            Modulo.Dispose()
             Call Actualizar()
         Else
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
