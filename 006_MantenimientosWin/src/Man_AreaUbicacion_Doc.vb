@@ -83,6 +83,7 @@ Public Class Man_AreaUbicacion_Doc
         F.Id_Registro = 0
         F.TBUbicacion_Area = TB
         F.ShowDialog()
+        F.Dispose()
         ' Reloads after the dialog closes, whatever its result.
         Actualizar()
     End Sub
@@ -99,6 +100,7 @@ Public Class Man_AreaUbicacion_Doc
                 ' right after, so that table is not reused.
                 F.TBUbicacion_Area = TB
                 F.ShowDialog()
+                F.Dispose()
                 Actualizar()
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
@@ -120,6 +122,7 @@ Public Class Man_AreaUbicacion_Doc
             ' The check uses idubicacion_area, but the dialog receives the row's idauditoria.
             F.Id_Registro = GridView2.GetFocusedRowCellValue("idauditoria")
             F.ShowDialog()
+            F.Dispose()
             Actualizar()
         Else
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
