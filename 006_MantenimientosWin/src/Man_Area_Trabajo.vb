@@ -66,6 +66,7 @@ Public Class Man_Area_Trabajo
 
                     btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FA_VEN_ListaPrecios, eTipoAcceso.Agregar), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FA_VEN_ListaPrecios, eTipoAcceso.Actualizar), BarItemVisibility.Always, BarItemVisibility.Never)
+                    btnEliminar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FA_VEN_ListaPrecios, eTipoAcceso.Actualizar), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FA_VEN_ListaPrecios, eTipoAcceso.Excel), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FA_VEN_ListaPrecios, eTipoAcceso.Auditoria), BarItemVisibility.Always, BarItemVisibility.Never)
 
@@ -73,6 +74,7 @@ Public Class Man_Area_Trabajo
 
                     btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Areas, eTipoAcceso.Agregar), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Areas, eTipoAcceso.Actualizar), BarItemVisibility.Always, BarItemVisibility.Never)
+                    btnEliminar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Areas, eTipoAcceso.Actualizar), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Areas, eTipoAcceso.Excel), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Areas, eTipoAcceso.Auditoria), BarItemVisibility.Always, BarItemVisibility.Never)
 
@@ -205,7 +207,7 @@ Public Class Man_Area_Trabajo
 
     Private Sub btnEliminar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEliminar.ItemClick
 
-        If GridView2.GetFocusedRowCellValue("area_trabajo") > 0 Then
+        If btnEliminar.Visibility = BarItemVisibility.Always AndAlso GridView2.GetFocusedRowCellValue("area_trabajo") > 0 Then
             Dim msj As New Win.Mensaje_Confirmacion
             msj.Titulo = "Area de trabajo"
             msj.Mensaje = "¿Esta seguro de eliminar el Área :" & GridView2.GetFocusedRowCellValue("descripcion") & "?"
