@@ -38,6 +38,7 @@ Public Class Man_Buen_Contribuyente
         Importar_Inicio()
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed Then Exit Sub
         Importar_Fin()
     End Sub
     Sub ValidaUsuario()
@@ -66,8 +67,9 @@ Public Class Man_Buen_Contribuyente
         OpenFileDialog1.DefaultExt = "*.txt"
         OpenFileDialog1.Filter = "Archivo .txt | *.txt"
         If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then Exit Sub
-        Dim objReader As New System.IO.StreamReader(OpenFileDialog1.FileName)
-        Cadena = objReader.ReadToEnd()
+        Using objReader As New System.IO.StreamReader(OpenFileDialog1.FileName)
+            Cadena = objReader.ReadToEnd()
+        End Using
         str = Cadena.Split(vbNewLine)
         ' The file needs at least one line after the header. A file with no line break is rejected
         ' before the worker starts.
@@ -94,6 +96,7 @@ Public Class Man_Buen_Contribuyente
             ' Index 0 is skipped, so the first line of the file is treated as a header and is
             ' never imported.
             For I = 1 To str.Length - 1
+                If BackgroundWorker1.CancellationPending Then Exit Sub
                 str_Final = str(I).Split("|")
                 ' Lines without a pipe, such as a blank last line, are dropped. Only the first two
                 ' fields are used, so "A|B|C" gives RUC "A" and name "B".
@@ -104,6 +107,7 @@ Public Class Man_Buen_Contribuyente
                     BE.Add(obj_BE)
                 End If
             Next
+            If BackgroundWorker1.CancellationPending Then Exit Sub
             Importado = Buen_Contribuyente_BL.Nuevo(BE)
         Catch ex As Exception
             Msje_Error = ex.Message
