@@ -75,10 +75,10 @@ Public Class Man_Canal
 
                     btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Man_Canal, eTipoAcceso.Auditoria), BarItemVisibility.Always, BarItemVisibility.Never)
 
-                ' In module 28 rights come from the Reportes program, and read access alone shows
+                ' In module 28 rights come from the Reportes program, and create access shows
                 ' the new button.
                 Case 28
-                    btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Reportes, eTipoAcceso.Lectura), BarItemVisibility.Always, BarItemVisibility.Never)
+                    btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Reportes, eTipoAcceso.Nuevo), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Reportes, eTipoAcceso.Editar), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Reportes, eTipoAcceso.Exportar), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnAuditoria.Visibility = BarItemVisibility.Never
