@@ -23,8 +23,9 @@ Partial Class Man_CentrosComerciales
         Dim StyleFormatCondition1 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
         Dim StyleFormatCondition2 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
         Me.check = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
-        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.components = New System.ComponentModel.Container()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar2 = New DevExpress.XtraBars.Bar()
         Me.btnNuevo = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnEditar = New DevExpress.XtraBars.BarLargeButtonItem()
@@ -326,7 +327,7 @@ Partial Class Man_CentrosComerciales
         Me.centro_comercial.Caption = "Descripción"
         Me.centro_comercial.FieldName = "centro_comercial"
         Me.centro_comercial.Name = "centro_comercial"
-        Me.centro_comercial.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "codigo_marca", "Total de registros: {0: #,#0}")})
+        Me.centro_comercial.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "centro_comercial", "Total de registros: {0: #,#0}")})
         Me.centro_comercial.Visible = True
         Me.centro_comercial.VisibleIndex = 1
         Me.centro_comercial.Width = 125
