@@ -145,7 +145,9 @@ Public Class Man_CentrosComerciales
       Dim NombreArchivo As String
       ' The appended ".xls" lets Process.Start open the file with whatever program is associated
       ' with that extension.
-      NombreArchivo = My.Computer.FileSystem.GetTempFileName.ToString & "_CentroComerciales.xls"
+      Dim ArchivoTemporal As String = My.Computer.FileSystem.GetTempFileName.ToString
+      NombreArchivo = ArchivoTemporal & "_CentroComerciales.xls"
+      My.Computer.FileSystem.DeleteFile(ArchivoTemporal)
       GridView2.ExportToXls(NombreArchivo)
       AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
       Process.Start(NombreArchivo)
