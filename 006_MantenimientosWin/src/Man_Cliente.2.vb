@@ -164,8 +164,10 @@ Partial Public Class Man_Cliente
 
     Public Sub Exportar()
         ' GetTempFileName creates an empty .tmp file and returns its path. The suffix makes a
-        ' separate name, such as "tmpA1B2.tmp_Clientes.xls", and the .tmp file stays behind.
-        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Clientes.xls"
+        ' separate name, such as "tmpA1B2.tmp_Clientes.xls", and the .tmp file is then deleted.
+        Dim Temporal As String = My.Computer.FileSystem.GetTempFileName().ToString()
+        Dim Archivo As String = Temporal & "_Clientes.xls"
+        My.Computer.FileSystem.DeleteFile(Temporal)
         GridView1.ExportToXls(Archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file in whatever program Windows associates with .xls.
