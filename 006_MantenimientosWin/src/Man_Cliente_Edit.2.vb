@@ -218,7 +218,7 @@ Partial Public Class Man_Cliente_Edit
                     txtContacto.EditValue = dt.Rows(0).Table(0)("contacto")
                     ' When the contact's phone is empty, the phone stored on the person record is
                     ' kept instead.
-                    If dt.Rows(0).Table(0)("telefono") = "" Then
+                    If IsDBNull(dt.Rows(0).Table(0)("telefono")) OrElse dt.Rows(0).Table(0)("telefono") = "" Then
                         'Si no tiene contacto, tomar el telefono del guardado en persona
                         txtTelefono.EditValue = BE.Telefono
                     Else

@@ -153,6 +153,10 @@ Public Class ComercialTests
         Try
             Dim id = Persona_BL.Nuevo(New Persona_BE With {.Persona = "EMPRESA HD " & ruc, .Flag_PNatural = "N", .Tipo_Identidad = "01", .Numero_Identidad = ruc,
                 .Contactos = New List(Of Persona_BE.ContactoBE) From {New Persona_BE.ContactoBE With {.Secuencia = 1, .Ciudad = "AREQUIPA", .Telefono2 = "054223344"}}}, 1)
+            Using pantalla As New Man_Cliente_Edit With {.Id_Registro = id}   ' its contact has no phone (null): the load goes on past it
+                pantalla.Show()
+                Assert.Equal("AREQUIPA 054223344", Ctl(pantalla, "txtCiudad").EditValue & " " & Ctl(pantalla, "txtFax").EditValue)
+            End Using
             Using pantalla As New HD_ClienteEdit With {.Id_Registro = id}
                 pantalla.Show()
                 Assert.Equal("AREQUIPA 054223344", Ctl(pantalla, "txtCiudad").EditValue & " " & Ctl(pantalla, "txtFax").EditValue)
