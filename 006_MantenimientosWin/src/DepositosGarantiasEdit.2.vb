@@ -231,17 +231,16 @@ Partial Public Class DepositosGarantiasEdit
 
     Sub grabar_voucher()
 
-        ' An exception here is shown and passed on, so grabar does not save with whatever
+        ' An exception here passes on to grabar, which shows it and does not save with whatever
         ' BEVou holds.
-        Try
+        ' The period comes from the emission date; an empty date takes today's.
+        Dim fechaPeriodo As Date = CDate(If(deFechaEmision.EditValue, Now))
             ' Only options 1, 2 and 3 fill the voucher. Any other value leaves BEVou as it was.
             Select Case rgTipo.EditValue
                 Case 1
                     BEVou.IdVoucher = 0
-                    ' The period and Fecha both come from the emission date. An empty date takes today's
-                    ' period.
-                    BEVou.Anio = CDate(If(deFechaEmision.EditValue, Now)).Year
-                    BEVou.Mes = CDate(If(deFechaEmision.EditValue, Now)).Month
+                    BEVou.Anio = fechaPeriodo.Year
+                    BEVou.Mes = fechaPeriodo.Month
                     BEVou.Codigo_Libro = "004"
                     BEVou.Fecha = deFechaEmision.EditValue
                     BEVou.Glosa = "ANTICIPO"
@@ -255,7 +254,9 @@ Partial Public Class DepositosGarantiasEdit
                     Dim DetallesD As List(Of Voucher_BE.DetalleBE) = New List(Of Voucher_BE.DetalleBE)
                     Dim CBDet As New Cuenta_Banco_BE.DetalleBE
                     Dim importe As Decimal = CDec(txtImportePrestamo.EditValue)
-                    Dim importeDolares As Decimal = Nothing
+                    ' The soles amount is divided by the rate. For example, 100 at a rate of
+                    ' 3.75 gives about 26.67.
+                    Dim importeDolares As Decimal = If(BEVou.Tipo_Cambio = 0, 0, importe / BEVou.Tipo_Cambio)
                     Dim importeSoles As Decimal = importe
                     ' Lines are numbered from 1 in the order they are added.
                     Secuencia = Secuencia + 1
@@ -291,9 +292,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det.Moneda = BEVou.Moneda
 
                     Det.Importe_Soles = importe
-                    ' The soles amount is divided by the rate. For example, 100 at a rate of
-                    ' 3.75 gives about 26.67.
-                    Det.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles / BEVou.Tipo_Cambio)
+                    Det.Importe_Dolares = importeDolares
                     DetallesD.Add(Det)
 
 
@@ -327,7 +326,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det.Moneda = BEVou.Moneda
 
                     Det.Importe_Soles = importeSoles
-                    Det.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles / BEVou.Tipo_Cambio)
+                    Det.Importe_Dolares = importeDolares
 
                     DetallesD.Add(Det)
 
@@ -338,8 +337,8 @@ Partial Public Class DepositosGarantiasEdit
                 Case 2 'regularizar
 
                     BEVou.IdVoucher = 0
-                    BEVou.Anio = CDate(If(deFechaEmision.EditValue, Now)).Year
-                    BEVou.Mes = CDate(If(deFechaEmision.EditValue, Now)).Month
+                    BEVou.Anio = fechaPeriodo.Year
+                    BEVou.Mes = fechaPeriodo.Month
                     BEVou.Codigo_Libro = "004"
                     BEVou.Fecha = deFechaEmision.EditValue
                     BEVou.Glosa = "REGULARIZACION"
@@ -353,7 +352,7 @@ Partial Public Class DepositosGarantiasEdit
                     Dim DetallesD_ As List(Of Voucher_BE.DetalleBE) = New List(Of Voucher_BE.DetalleBE)
                     Dim CBDet_ As New Cuenta_Banco_BE.DetalleBE
                     Dim importe_ As Decimal = CDec(txtImportePrestamo.EditValue)
-                    Dim importeDolares_ As Decimal = Nothing
+                    Dim importeDolares_ As Decimal = If(BEVou.Tipo_Cambio = 0, 0, importe_ / BEVou.Tipo_Cambio)
                     Dim importeSoles_ As Decimal = importe_
                     Secuencia_ = Secuencia_ + 1
 
@@ -386,7 +385,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det_.Moneda = BEVou.Moneda
 
                     Det_.Importe_Soles = importe_
-                    Det_.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles_ / BEVou.Tipo_Cambio)
+                    Det_.Importe_Dolares = importeDolares_
                     DetallesD_.Add(Det_)
 
 
@@ -418,7 +417,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det_.Moneda = BEVou.Moneda
 
                     Det_.Importe_Soles = importeSoles_
-                    Det_.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles_ / BEVou.Tipo_Cambio)
+                    Det_.Importe_Dolares = importeDolares_
 
                     DetallesD_.Add(Det_)
 
@@ -428,8 +427,8 @@ Partial Public Class DepositosGarantiasEdit
                 Case 3
 
                     BEVou.IdVoucher = 0
-                    BEVou.Anio = CDate(If(deFechaEmision.EditValue, Now)).Year
-                    BEVou.Mes = CDate(If(deFechaEmision.EditValue, Now)).Month
+                    BEVou.Anio = fechaPeriodo.Year
+                    BEVou.Mes = fechaPeriodo.Month
                     BEVou.Codigo_Libro = "004"
                     BEVou.Fecha = deFechaEmision.EditValue
                     BEVou.Glosa = "ANTICIPO"
@@ -444,7 +443,7 @@ Partial Public Class DepositosGarantiasEdit
                     Dim DetallesD_2 As List(Of Voucher_BE.DetalleBE) = New List(Of Voucher_BE.DetalleBE)
                     Dim CBDet_2 As New Cuenta_Banco_BE.DetalleBE
                     Dim importe_2 As Decimal = CDec(txtImportePrestamo.EditValue)
-                    Dim importeDolares_2 As Decimal = Nothing
+                    Dim importeDolares_2 As Decimal = If(BEVou.Tipo_Cambio = 0, 0, importe_2 / BEVou.Tipo_Cambio)
                     Dim importeSoles_2 As Decimal = importe_2
                     Secuencia_2 = Secuencia_2 + 1
 
@@ -477,7 +476,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det_2.Moneda = BEVou.Moneda
 
                     Det_2.Importe_Soles = importe_2
-                    Det_2.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles_2 / BEVou.Tipo_Cambio)
+                    Det_2.Importe_Dolares = importeDolares_2
                     DetallesD_2.Add(Det_2)
 
 
@@ -509,7 +508,7 @@ Partial Public Class DepositosGarantiasEdit
                     Det_2.Moneda = BEVou.Moneda
 
                     Det_2.Importe_Soles = importeSoles_2
-                    Det_2.Importe_Dolares = If(BEVou.Tipo_Cambio = 0, 0, importeSoles_2 / BEVou.Tipo_Cambio)
+                    Det_2.Importe_Dolares = importeDolares_2
 
                     DetallesD_2.Add(Det_2)
 
@@ -517,11 +516,6 @@ Partial Public Class DepositosGarantiasEdit
 
             End Select
 
-
-        Catch ex As Exception
-            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
-            Throw
-        End Try
 
 
     End Sub

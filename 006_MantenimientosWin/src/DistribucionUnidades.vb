@@ -136,11 +136,10 @@ Public Class DistribucionUnidades
 
 
         ' The summed total is passed to the import screen as CantProductos.
-        Dim totalProductos As Decimal = 0
+        CantidadProducos = 0
         For Each _Producto As DataRow In TB_DistTRF.Rows
-            totalProductos = totalProductos + _Producto("cantidad")
+            CantidadProducos = CantidadProducos + _Producto("cantidad")
         Next
-        CantidadProducos = totalProductos
 
         gcPrincipal.DataSource = TB_DistTRF
         gvPrincipal.RefreshData()
@@ -350,10 +349,8 @@ Public Class DistribucionUnidades
         End If
 
         _Producto = TB_DistTRF.NewRow
-        secuencia = 0
-        For Each _dr As DataRow In TB_DistTRF.Rows
-            If CInt(_dr("secuencia")) > secuencia Then secuencia = CInt(_dr("secuencia"))
-        Next
+        Dim maxSec As Object = TB_DistTRF.Compute("MAX(secuencia)", "")
+        secuencia = If(IsDBNull(maxSec), 0, CInt(maxSec))
 
         ' This second lookup uses the company that has passed validation, and its result is stored
         ' on the row.

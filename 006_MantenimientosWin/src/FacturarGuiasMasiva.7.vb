@@ -66,7 +66,7 @@ Partial Public Class FacturarGuiasMasiva
             End If
             '*********************************************************************************************************
 
-            Dim Msg As New Mensaje_Confirmacion
+            Using Msg As New Mensaje_Confirmacion
             Msg.Titulo = "Credito"
             Msg.Mensaje = "¿Desea Grabar el Credito?"
             Msg.ShowDialog()
@@ -109,7 +109,7 @@ Partial Public Class FacturarGuiasMasiva
                     Exit Sub
                 End If
             End If
-            Msg.Dispose()
+            End Using
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try

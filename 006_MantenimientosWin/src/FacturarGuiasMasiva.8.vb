@@ -61,7 +61,7 @@ Partial Public Class FacturarGuiasMasiva
                 End If
             End If
 
-            Dim MMensajes As New Mensaje_Confirmacion
+            Using MMensajes As New Mensaje_Confirmacion
             MMensajes.Titulo = "Doc. Venta"
             MMensajes.Mensaje = "¿Desea Grabar el Doc. Venta?"
             MMensajes.ShowDialog()
@@ -107,7 +107,7 @@ Partial Public Class FacturarGuiasMasiva
                     End If
                 End If
             End If
-            MMensajes.Dispose()
+            End Using
 
         Catch ex As Exception
             If _Id_Registro > 0 Then

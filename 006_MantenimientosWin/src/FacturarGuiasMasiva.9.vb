@@ -185,9 +185,6 @@ Partial Public Class FacturarGuiasMasiva
             Next
             ds.Tables(0).AcceptChanges()
 
-            Dim pathtmp As String = My.Computer.FileSystem.GetTempFileName()
-            Dim pathpos As String = pathtmp + "_repx"
-
             Dim tbPlantilla As DataTable = Plantilla_BL.Lista_CB(7, "N")
             Dim archivo As String = ""
 
@@ -195,7 +192,6 @@ Partial Public Class FacturarGuiasMasiva
                 archivo = tbPlantilla.Rows(0)("archivo").ToString
             Else
                 AlertControl1.Show(Me, "Error", "Debe crear una plantilla para LxC", "", My.Resources.problema)
-                System.IO.File.Delete(pathtmp)
                 Return
             End If
 
@@ -204,6 +200,8 @@ Partial Public Class FacturarGuiasMasiva
 
             rpt.SqlConnection1.ConnectionString = General.Conexion
 
+            Dim pathtmp As String = My.Computer.FileSystem.GetTempFileName()
+            Dim pathpos As String = pathtmp + "_repx"
             System.IO.File.WriteAllText(pathpos, archivo)
 
             rpt.LoadLayout(pathpos)

@@ -115,7 +115,7 @@ Partial Public Class FacturarPedidosLinio
             ' 118, 118 / 1.18 = 100, so impuesto = 18.
             impuesto = subtotal - (subtotal / ((100 + IGV) / 100))
 
-            total = subtotal
+            total = subtotal + impuesto
 
             BE.IdTransaccion = 0
             BE.IdSucursal = gvPrincipal.GetFocusedRowCellValue("idsucursal")

@@ -36,7 +36,6 @@ Public Class FrmBandejaVentasTiendas
                 If BandejaColas_BL.ExisteAsincrono("idsucursal=" & idSucursal.ToString(Globalization.CultureInfo.InvariantCulture) & " and CONCAT(CONVERT(INT, CASE WHEN IsNumeric(CONVERT(VARCHAR(12), CODIGO_DOCUMENTO)) = 1 then CONVERT(VARCHAR(12), CODIGO_DOCUMENTO) else 0 End),NUMERO_SERIE,NUMERO_DOCUMENTO) = '" & row("IDORDER").ToString().Replace("'", "''") & "'").Rows.Count > 0 Then
                     BandejaColas_BL.ActualizarMQ(row("secuencial"), "26", "2")
                 Else
-                    Try
                         Dim idProceso = 0
                         Dim objDocumentoVentaAsincrono = New DocumentoVentaAsincrono_BE
                         ' "&nbsp;" sequences in the message text become plain spaces before the
@@ -48,9 +47,6 @@ Public Class FrmBandejaVentasTiendas
                         ' Reached only when registration returns without throwing. A failure skips
                         ' this update and moves to the next row.
                         BandejaColas_BL.ActualizarMQ(row("secuencial"), "42", "1")
-                    Catch ex As Exception
-                        System.Diagnostics.Trace.TraceError("ProcesarVentas secuencial " & row("secuencial").ToString() & ": " & ex.ToString())
-                    End Try
                 End If
                 Catch exFila As Exception
                     Trace.TraceError("ProcesarVentas secuencial " & row("secuencial").ToString() & ": " & exFila.ToString())

@@ -27,11 +27,7 @@ Public Class GrupoAprobadores
     ''' Runs on the worker thread, so it must not touch any control.
     ''' </summary>
     Public Sub hilo_inicio()
-        Try
-            TBAprobaciones = Aprobaciones_BL.traerCabecerasGrupoAprobaciones
-        Catch ex As Exception
-            Throw
-        End Try
+        TBAprobaciones = Aprobaciones_BL.traerCabecerasGrupoAprobaciones
     End Sub
 
     ''' <summary>

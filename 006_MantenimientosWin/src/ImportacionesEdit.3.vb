@@ -220,8 +220,10 @@ Partial Public Class ImportacionesEdit
                     ' 10,000.00 plus expenses 1,500.00 gives a real total of 11,500.00, and 11,500
                     ' / 10,000 − 1 = 0.15, shown as 15.00 %. An ordered total of zero leaves the
                     ' real factor as it was.
-                    If Decimal.Parse(IIf(txtTotalPedido.EditValue.ToString = "", 0, txtTotalPedido.EditValue)) <> 0 Then txtFactorReal.EditValue = String.Format("{0:#,###.00}", (Decimal.Parse(txtTotalReal.EditValue.ToString) / Decimal.Parse(IIf(txtTotalPedido.EditValue.ToString = "", 0, txtTotalPedido.EditValue)) - 1) * 100) & " %"
-                    If Decimal.Parse(IIf(txtTotalPedidoME.EditValue.ToString = "", 0, txtTotalPedidoME.EditValue)) <> 0 Then txtFactorRealME.EditValue = String.Format("{0:#,###.00}", (Decimal.Parse(txtTotalRealME.EditValue.ToString) / Decimal.Parse(IIf(txtTotalPedidoME.EditValue.ToString = "", 0, txtTotalPedidoME.EditValue)) - 1) * 100) & " %"
+                    Dim totalPedido As Decimal = Decimal.Parse(IIf(txtTotalPedido.EditValue.ToString = "", 0, txtTotalPedido.EditValue))
+                    Dim totalPedidoME As Decimal = Decimal.Parse(IIf(txtTotalPedidoME.EditValue.ToString = "", 0, txtTotalPedidoME.EditValue))
+                    If totalPedido <> 0 Then txtFactorReal.EditValue = String.Format("{0:#,###.00}", (Decimal.Parse(txtTotalReal.EditValue.ToString) / totalPedido - 1) * 100) & " %"
+                    If totalPedidoME <> 0 Then txtFactorRealME.EditValue = String.Format("{0:#,###.00}", (Decimal.Parse(txtTotalRealME.EditValue.ToString) / totalPedidoME - 1) * 100) & " %"
 
                 End If
                 lblPorcentaje.Visible = True

@@ -147,12 +147,7 @@ Partial Public Class ImportacionesEdit
             msg.ShowDialog()
             If msg.Respuesta Then
                 For Each dr_gasto_eliminar As DataRow In TBCompras.Select("ok=" & True & "")
-                    Dim dt_detalles As New DataTable
-                    dt_detalles = Compra_Orden_BL.Listar_Todos_Detalles(dr_gasto_eliminar("idorden"))
                     Dim dr_detaBorrar As DataRow = Nothing
-                    For Each item_det As DataRow In dt_detalles.Rows
-                        item_det.Delete()
-                    Next
                     ' DataTable.Select returns an array, so deleting rows inside this loop does
                     ' not break the enumeration. The deleted rows stay in TBDet until
                     ' AcceptChanges.
@@ -160,7 +155,6 @@ Partial Public Class ImportacionesEdit
                         dr_detaBorrar = dr_deta_item
                         dr_detaBorrar.Delete()
                     Next
-                    dt_detalles.AcceptChanges()
                     gcProductos.DataSource = TBDet
                     gvProductos.RefreshData()
                     dr_gasto_eliminar.Delete()

@@ -109,8 +109,8 @@ Public Class KardexVsAsientos
             Dim __filtro As String = ""
 
             ' Casting to DATE drops the time of day, so both end dates count as whole days.
-            __filtro = " AND ( CAST ( A.FECHA AS DATE ) BETWEEN '" & CDate(deFechaInicio.EditValue).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & _
-            "' AND '" & CDate(deFechaFin.EditValue).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "') "
+            __filtro = " AND ( CAST ( A.FECHA AS DATE ) BETWEEN '" & Definiciones.MiFecha(deFechaInicio.EditValue).Substring(0, 8) & _
+            "' AND '" & Definiciones.MiFecha(deFechaFin.EditValue).Substring(0, 8) & "') "
 
             ' With no warehouse checked, the query is not filtered by warehouse.
             If cboAlmacen.EditValue = "" Or cboAlmacen.EditValue = Nothing Then

@@ -64,7 +64,7 @@ Public Class KardexVsVoucherXCuenta
     Public Sub actualizar_inicio()
         Try
             Dim where As String = ""
-            where = " AND ( CAST ( A.FECHA AS DATE ) BETWEEN '" & CDate(deFechaInicio.EditValue).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' AND '" & CDate(deFechaFin.EditValue).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "') "
+            where = " AND ( CAST ( A.FECHA AS DATE ) BETWEEN '" & BusinessEntities.Definiciones.MiFecha(deFechaInicio.EditValue).Substring(0, 8) & "' AND '" & BusinessEntities.Definiciones.MiFecha(deFechaFin.EditValue).Substring(0, 8) & "') "
             If cboAlmacen.EditValue = "" Or cboAlmacen.EditValue = Nothing Then
             Else : where &= " AND A.IDALMACEN IN ( " & listaAlmacenes(cboAlmacen.EditValue) & ") "
             End If

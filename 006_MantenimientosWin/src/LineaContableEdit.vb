@@ -220,10 +220,7 @@ Public Class LineaContableEdit
             msg.ShowDialog()
             If msg.Respuesta = True Then
                 ' Only the focused row is removed.
-                Dim roew As DataRow() = {gvCuentas.GetFocusedDataRow()}
-                For Each dr As DataRow In roew
-                    TB.Rows.Remove(dr)
-                Next
+                TB.Rows.Remove(gvCuentas.GetFocusedDataRow())
                 TB.AcceptChanges()
                 gvCuentas.RefreshData()
             End If

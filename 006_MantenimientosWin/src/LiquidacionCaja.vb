@@ -35,15 +35,9 @@ Public Class LiquidacionCaja
 
     Sub hilo_inicio()
 
-        Try
-
-            ' Runs on the worker thread from DoWork. If the query fails, the exception is passed
-            ' on to RunWorkerCompleted and the grid is not rebound.
-            TB = OrdenDistribucion_BL.traerODLiquidacionCaja(deFechaInicio.EditValue, deFechaFin.EditValue, "")
-
-        Catch ex As Exception
-            Throw
-        End Try
+        ' Runs on the worker thread from DoWork. If the query fails, the exception is passed
+        ' on to RunWorkerCompleted and the grid is not rebound.
+        TB = OrdenDistribucion_BL.traerODLiquidacionCaja(deFechaInicio.EditValue, deFechaFin.EditValue, "")
     End Sub
 
     ''' <summary>

@@ -457,7 +457,6 @@ Public Class LiquidacionCajaEdit
     ''' sides match. For example, debits 600 + 100 + 200 + 100 = 1000 equal a credit of 1000.
     ''' </summary>
     Public Sub grabarVoucher()
-        Try
             ' The voucher year and month come from the current date, not from the date chosen on
             ' screen.
             BEVou.Anio = Now.Year
@@ -660,9 +659,6 @@ Public Class LiquidacionCajaEdit
             lDetalle.Add(oVoucher_Detalle)
             BEVou.Detalles = lDetalle
 
-        Catch ex As Exception
-            Throw
-        End Try
     End Sub
     Private Sub txtAnticipos_EditValueChanged(sender As Object, e As EventArgs) Handles txtAnticipos.EditValueChanged
         If IsInitializing Then Exit Sub

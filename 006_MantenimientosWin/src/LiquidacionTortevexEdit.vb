@@ -21,10 +21,6 @@ Public Class LiquidacionTortevexEdit
     ''' Tax rate as a percentage, set by facturacion from the emission date.
     ''' </summary>
     Dim igv As Decimal
-    ''' <summary>
-    ''' Set by facturacion when the document header dialog was confirmed.
-    ''' </summary>
-    Dim cabeceraConfirmada As Boolean
 
 
     Private _padre As LiquidacionTortevex
@@ -116,18 +112,15 @@ Public Class LiquidacionTortevexEdit
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema.", msg_error, My.Resources.problema)
             msg_error = ""
-            beProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-            gcVentas.DataSource = TB
-            gvVentas.BestFitColumns()
         Else
 
             AlertControl1.Show(Me, "Éxito", "Busqueda de códigos terminada.", msg_error, My.Resources.accept)
-            ' Both paths hide the progress bar and bind the grid.
-            beProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-            gcVentas.DataSource = TB
-            gvVentas.BestFitColumns()
 
         End If
+        ' Both paths hide the progress bar and bind the grid.
+        beProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        gcVentas.DataSource = TB
+        gvVentas.BestFitColumns()
     End Sub
 
     Private Sub btnSalir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
@@ -177,8 +170,7 @@ Public Class LiquidacionTortevexEdit
                 formResp.ShowDialog()
 
                 If formResp.Respuesta Then
-                    facturacion()
-                    If Not cabeceraConfirmada Then
+                    If Not facturacion() Then
                         Exit Sub
                     End If
 
@@ -327,7 +319,10 @@ Public Class LiquidacionTortevexEdit
 
         Next
     End Sub
-    Public Sub facturacion()
+    ''' <summary>
+    ''' Returns whether the document header dialog was confirmed.
+    ''' </summary>
+    Public Function facturacion() As Boolean
 
 
         Dim cabecera As New CabeceraDocumento
@@ -336,7 +331,6 @@ Public Class LiquidacionTortevexEdit
 
         cabecera.ShowDialog()
 
-        cabeceraConfirmada = (cabecera.Tag = 1)
         If cabecera.Tag = 1 Then
 
             '''''''''' guardar data cabecera
@@ -532,7 +526,8 @@ Public Class LiquidacionTortevexEdit
             BEFactura.Detalles = Detalles
 
         End If
-    End Sub
+        Return cabecera.Tag = 1
+    End Function
     Private Sub btnGuardar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGuardar.ItemClick
         Try
             ' validar returns True when the input is invalid.

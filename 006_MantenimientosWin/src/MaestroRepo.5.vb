@@ -63,7 +63,6 @@ Partial Public Class MaestroRepo
 
 
         If Not rLinea Is Nothing Then
-            ok = False
 
             For Each row As DataRow In TBLineas.Select("IDCATEGORIA=" & pIdCategoria)
                 row("ok") = False

@@ -39,9 +39,8 @@ Public Class MaestroRepoClonarTienda
 
             Dim dvd As DataView = TBTiendaDestino.DefaultView
             dvd.RowFilter = " CODIGO_MARCA =" & codigo_marca_producto
-            ' dtd is the whole destination table, not a filtered copy. The brand filter lives on
-            ' its DefaultView, which the grid shows, but Select and Rows ignore it.
-            dtd = dvd.Table
+            ' dtd is a copy of the brand's rows only, so Select and Rows see just what the grid shows.
+            dtd = dvd.ToTable()
 
             gcTienda.DataSource = dtd
             gvTienda.BestFitColumns()
@@ -72,7 +71,7 @@ Public Class MaestroRepoClonarTienda
             rpta = True
         End If
 
-        If dtd.Select("ok = True and CODIGO_MARCA =" & codigo_marca_producto).Count = 0 Then
+        If dtd.Select("ok = True").Count = 0 Then
             AlertControl1.Show(Me, "Denegado", "Debe seleccionar al menos una Tienda de la lista.", "", My.Resources.problema)
 
             rpta = True
@@ -151,13 +150,13 @@ Public Class MaestroRepoClonarTienda
             btnMarcarTodasTiendas.Text = "Desmarcar Todos"
 
             ' This covers only the rows of the current brand.
-            For Each x In dtd.Select("CODIGO_MARCA =" & codigo_marca_producto)
+            For Each x In dtd.Rows
                 x("ok") = True
             Next
         Else
             btnMarcarTodasTiendas.Text = "Marcar Todos"
 
-            For Each x In dtd.Select("CODIGO_MARCA =" & codigo_marca_producto)
+            For Each x In dtd.Rows
                 x("ok") = False
             Next
 

@@ -207,7 +207,7 @@ Public Class Man_Area_Trabajo
 
     Private Sub btnEliminar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEliminar.ItemClick
 
-        If btnEliminar.Visibility = BarItemVisibility.Always AndAlso GridView2.GetFocusedRowCellValue("area_trabajo") > 0 Then
+        If GridView2.GetFocusedRowCellValue("area_trabajo") > 0 Then
             Dim msj As New Win.Mensaje_Confirmacion
             msj.Titulo = "Area de trabajo"
             msj.Mensaje = "¿Esta seguro de eliminar el Área :" & GridView2.GetFocusedRowCellValue("descripcion") & "?"
