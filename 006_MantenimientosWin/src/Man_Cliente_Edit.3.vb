@@ -75,8 +75,7 @@ Partial Public Class Man_Cliente_Edit
 
             'inicializar Email1 para que no me joda con TD quitando Email a todos
             BE.EMail1 = ""
-            ' "S" makes a valid email mandatory. "N" clears the text and leaves the editor holding
-            ' "N".
+            ' "S" makes a valid email mandatory. "N" clears the text and leaves the editor empty.
             If chkNoMailing.EditValue = "S" Then
                 If ValidaEmailDni(1, txtEmail.EditValue) = False Then
                     AlertControl1.Show(Me, "Denegado", "Debe ingresar un Email Valido.", "error", My.Resources.problema)
@@ -87,7 +86,7 @@ Partial Public Class Man_Cliente_Edit
                 End If
             ElseIf chkNoMailing.EditValue = "N" Then
                 txtEmail.Text = ""
-                txtEmail.EditValue = "N"
+                txtEmail.EditValue = ""
             End If
 
             ' "S" requires a birth date. "N" clears it, so no date is saved.
@@ -146,8 +145,8 @@ Partial Public Class Man_Cliente_Edit
             BE.flag_fecha_nac = chkNoCumple.EditValue
             BE.fecha_nac = deFechaNacimiento.EditValue
             BE.Sexo = rgSexo.EditValue
-            ' This replaces the EMail1 set above. When mailing is "N", the editor was just set to
-            ' "N", so that text is what gets stored.
+            ' This replaces the EMail1 set above. When mailing is "N", the editor was just cleared,
+            ' so an empty email is what gets stored.
             BE.EMail1 = txtEmail.EditValue
             ' IIf evaluates both branches. A DBNull mobile value becomes an empty string.
             BE.Movil = IIf(IsDBNull(txtCelular.EditValue), "", txtCelular.EditValue)
@@ -237,7 +236,7 @@ Partial Public Class Man_Cliente_Edit
             BE.flag_fecha_nac = chkNoCumple.EditValue
             ' Cumpleanio is day then month, each padded to two digits: day 5 and month 3 give
             ' "0503".
-            If cbMes.EditValue <> Nothing Or txtDia.EditValue = 0 Then
+            If cbMes.EditValue <> Nothing Or txtDia.EditValue <> 0 Then
                 BE.Cumpleanio = Val(txtDia.EditValue).ToString("00") & Val(cbMes.EditValue).ToString("00")
             Else
                 BE.Cumpleanio = ""
