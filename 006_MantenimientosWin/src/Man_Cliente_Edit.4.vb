@@ -160,7 +160,7 @@ Partial Public Class Man_Cliente_Edit
             If busCiudad.Tabla.Rows.Count > 0 Then
                 Dim str As String = busCiudad.Tabla.Rows(0).Item("codigo_ubigeo_real")
                 Dim str2 As String = str.Substring(0, 4)
-                busDistrito.Filtro = "codigo_pais='167' and tipo_ubigeo=3 "
+                busDistrito.Filtro = "codigo_pais='167' and tipo_ubigeo=3 and left(codigo_ubigeo_real,4)='" + str2 + "'"
             End If
         End If
 
@@ -366,8 +366,8 @@ Partial Public Class Man_Cliente_Edit
 
                 If Cadena.Length = 11 Then
                     Try
-                        num = Int32.Parse(Cadena) / 1
-
+                        Int64.Parse(Cadena)
+                        esValido = True
                     Catch ex As Exception
                         esValido = False
                     End Try
