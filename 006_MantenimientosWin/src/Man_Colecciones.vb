@@ -125,6 +125,7 @@ Public Class Man_Colecciones
         Frm.Id_Registro = 0
         Frm.TBColecciones = TB
         Frm.ShowDialog()
+        Frm.Dispose()
         ' The list is reloaded however the dialog was closed.
         Actualizar()
     End Sub
@@ -142,6 +143,7 @@ Public Class Man_Colecciones
                 Frm.Id_Registro = CInt(GridView2.GetFocusedRowCellValue("idcoleccion"))
                 Frm.TBColecciones = TB
                 Frm.ShowDialog()
+                Frm.Dispose()
                 Actualizar()
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
@@ -167,6 +169,7 @@ Public Class Man_Colecciones
             Dim Frm As New Ver_Auditoria()
             Frm.Id_Registro = CInt(GridView2.GetFocusedRowCellValue("idauditoria"))
             Frm.ShowDialog()
+            Frm.Dispose()
             Actualizar()
         Else
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
