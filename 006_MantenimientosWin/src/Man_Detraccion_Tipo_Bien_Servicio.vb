@@ -84,6 +84,7 @@ Public Class Man_Detraccion_Tipo_Bien_Servicio
         Dim Registro As New Man_Detraccion_Tipo_Bien_Servicio_Edit
         Registro.IdRegistro = ""
         Registro.ShowDialog()
+        Registro.Dispose()
         ' The list reloads after the dialog closes, whether or not anything was saved.
         Actualizar()
     End Sub
@@ -98,6 +99,7 @@ Public Class Man_Detraccion_Tipo_Bien_Servicio
                 Dim Registro As New Man_Detraccion_Tipo_Bien_Servicio_Edit
                 Registro.IdRegistro = GridView2.GetFocusedRowCellValue("codigo_detraccion")
                 Registro.ShowDialog()
+                Registro.Dispose()
                 Actualizar()
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
