@@ -80,6 +80,7 @@ Public Class Man_Empresa
             ' An id of 0 means a new record; Editar only passes ids above 0.
             .IdRegistro = 0
             .ShowDialog()
+            .Dispose()
         End With
         ' The grid reloads after the dialog closes, whether or not anything was saved.
         Actualizar()
@@ -93,6 +94,7 @@ Public Class Man_Empresa
                 With New Man_Empresa_Edit
                     .IdRegistro = GridView2.GetFocusedRowCellValue("idempresa")
                     .ShowDialog()
+                    .Dispose()
                 End With
                 Actualizar()
             Else
@@ -114,6 +116,7 @@ Public Class Man_Empresa
                 ' The dialog gets the row's audit id, not the company id checked above.
                 .Id_Registro = GridView2.GetFocusedRowCellValue("idauditoria")
                 .ShowDialog()
+                .Dispose()
             End With
             Actualizar()
         Else
