@@ -146,7 +146,7 @@ Public Class Man_Empresa_Edit
     Public Function GetJpegBytesForImage(ByVal theImage As Image) As Byte()
         Using stream As New IO.MemoryStream()
             theImage.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
-            Return stream.GetBuffer()
+            Return stream.ToArray()
         End Using
     End Function
 
