@@ -87,6 +87,7 @@ Public Class Man_Erp_Acceso
         Dim frm As New Man_Erp_Acceso_Edit
         frm.Id_Registro = 0
         frm.ShowDialog()
+        frm.Dispose()
         ' The list is reloaded whenever the dialog closes, whether or not anything was saved.
         Call Actualizar()
     End Sub
@@ -100,6 +101,7 @@ Public Class Man_Erp_Acceso
                 Dim frm As New Man_Erp_Acceso_Edit
                 frm.Id_Registro = GridView2.GetFocusedRowCellValue("idacceso")
                 frm.ShowDialog()
+                frm.Dispose()
                 Call Actualizar()
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
@@ -132,7 +134,9 @@ Public Class Man_Erp_Acceso
     Public Sub Exportar()
         ' The suffix is added to a fresh temporary file name, for example tmp5A3.tmp becomes
         ' tmp5A3.tmp_Accesos.xls.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_Accesos.xls"
+        Dim temporal As String = My.Computer.FileSystem.GetTempFileName().ToString()
+        My.Computer.FileSystem.DeleteFile(temporal)
+        Dim archivo As String = temporal + "_Accesos.xls"
         GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' The file opens in whatever program Windows has set for .xls files.
