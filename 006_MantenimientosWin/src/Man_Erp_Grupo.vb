@@ -95,6 +95,7 @@ Partial Public Class Man_Erp_Grupo
         ' An id of 0 opens the editor for a new group, while Editar passes a positive idgrupo.
         Dim fMant As New Man_Erp_Grupo_Edit With {.Id_Registro = 0}
         fMant.ShowDialog()
+        fMant.Dispose()
         ' The list is reloaded however the dialog was closed, since its result is not checked.
         Actualizar()
     End Sub
@@ -107,6 +108,7 @@ Partial Public Class Man_Erp_Grupo
             If GridView2.GetFocusedRowCellValue("idgrupo") > 0 Then
                 Dim fMant As New Man_Erp_Grupo_Edit With {.Id_Registro = CInt(GridView2.GetFocusedRowCellValue("idgrupo"))}
                 fMant.ShowDialog()
+                fMant.Dispose()
                 Actualizar()
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
