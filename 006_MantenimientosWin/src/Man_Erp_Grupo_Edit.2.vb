@@ -122,7 +122,10 @@ Partial Public Class Man_Erp_Grupo_Edit
 
         ' GetTempFileName creates an empty temp file. The appended suffix gives a separate name,
         ' so each export writes a new .xls file.
-        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName().ToString + "_Usuarios.xls"
+        ' The empty file itself is removed once its name is taken.
+        Dim ArchivoTemporal As String = My.Computer.FileSystem.GetTempFileName().ToString
+        Dim NombreArchivo As String = ArchivoTemporal + "_Usuarios.xls"
+        My.Computer.FileSystem.DeleteFile(ArchivoTemporal)
         GridView2.ExportToXls(NombreArchivo)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
