@@ -57,6 +57,7 @@ Public Class Man_Estado_Edit
             cbColor.EditValue = BE.Id_Color
             IdAuditoria = BE.IdAuditoria
         Catch ex As Exception
+            btnGrabar.Enabled = False
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
