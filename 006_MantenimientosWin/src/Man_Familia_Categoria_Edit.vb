@@ -104,11 +104,14 @@ Public Class Man_Familia_Categoria_Edit
                     ' The folder setting is joined straight to the id, so it must end with a path
                     ' separator. A setting of "" or "\" means no picture folder.
                     If My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_categorias_pos") + _Id_Registro + ".JPG") Then
-                        Dim file As New FileStream(ConfigurationManager.AppSettings("ruta_categorias_pos") + _Id_Registro + ".JPG", FileMode.Open, FileAccess.Read)
-                        peFoto.Image = System.Drawing.Image.FromStream(file, True, True)
-                        If Not IsDBNull(file) Then
-                            file.Close()
-                        End If
+                        Using file As New FileStream(ConfigurationManager.AppSettings("ruta_categorias_pos") + _Id_Registro + ".JPG", FileMode.Open, FileAccess.Read)
+                            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(file, True, True)
+                                peFoto.Image = New System.Drawing.Bitmap(img)
+                            End Using
+                            If Not IsDBNull(file) Then
+                                file.Close()
+                            End If
+                        End Using
 
 
                     End If
