@@ -45,11 +45,11 @@ Public Class Man_Familia_Categoria_Linea_SUNAT
         ' are ignored.
         Select Case e.KeyData
             Case Keys.S
-                Aceptar("S")
+                If btnSegmento.Enabled Then Aceptar("S")
             Case Keys.F
-                Aceptar("F")
+                If btnFamilia.Enabled Then Aceptar("F")
             Case Keys.C
-                Aceptar("C")
+                If btnClase.Enabled Then Aceptar("C")
         End Select
 
     End Sub
