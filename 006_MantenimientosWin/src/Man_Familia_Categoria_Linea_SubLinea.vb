@@ -40,13 +40,13 @@ Public Class Man_Familia_Categoria_Linea_SubLinea
     ''' Ctrl plus a letter does nothing.
     ''' </summary>
     Private Sub Tran_VentaRapida_Documento_A_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyData = Keys.C Then
+        If e.KeyData = Keys.C AndAlso btnCategoria.Enabled Then
             Aceptar("C")
-        ElseIf e.KeyData = Keys.L Then
+        ElseIf e.KeyData = Keys.L AndAlso btnLinea.Enabled Then
             Aceptar("L")
-        ElseIf e.KeyData = Keys.S Then
+        ElseIf e.KeyData = Keys.S AndAlso btnSubLinea.Enabled Then
             Aceptar("S")
-        ElseIf e.KeyData = Keys.G Then
+        ElseIf e.KeyData = Keys.G AndAlso btnGrupo.Enabled Then
             Aceptar("G")
         End If
 
