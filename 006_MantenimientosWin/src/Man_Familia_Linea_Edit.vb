@@ -137,10 +137,15 @@ Public Class Man_Familia_Linea_Edit
                     Dim Existe_Archivo As Boolean = My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_lineas_pos") & _Id_Registro & ".JPG")
                     If Existe_Archivo Then
                         Dim fs As New FileStream(ConfigurationManager.AppSettings("ruta_lineas_pos") & _Id_Registro & ".JPG", FileMode.Open, FileAccess.Read)
-                        peFoto.Image = Image.FromStream(fs, True, True)
-                        If Not IsDBNull(fs) Then
-                            fs.Close()
-                        End If
+                        Try
+                            Using img As Image = Image.FromStream(fs, True, True)
+                                peFoto.Image = New Bitmap(img)
+                            End Using
+                        Finally
+                            If Not IsDBNull(fs) Then
+                                fs.Close()
+                            End If
+                        End Try
                     End If
                 End If
             End If
