@@ -108,6 +108,9 @@ Public Class Man_Familia_Segmento_SUNAT_Edit
 
                 lbFPV.Caption = "Segmento (# " & _Id_Registro & ")"
                 Text = "Segmento (SUNAT) (# " & _Id_Registro & ")"
+                ' The record's own sequence, from its row in TBFamilia (the editor is not loaded
+                ' with it), so keeping that number is not taken for a duplicate.
+                secuencia_actual = Val(TBFamilia.Compute("max(secuencia_categoria)", "idsegmento_sunat = " & Val(_Id_Registro)).ToString())
 
             End If
 
