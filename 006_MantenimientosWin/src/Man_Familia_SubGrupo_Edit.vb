@@ -80,10 +80,13 @@ Public Class Man_Familia_SubGrupo_Edit
                     YFE = My.Computer.FileSystem.FileExists((System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") + _Id_Registro + ".JPG"))
                     If YFE = True Then
                         FE = New FileStream((System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") + _Id_Registro + ".JPG"), FileMode.Open, FileAccess.Read)
-                        Me.peFoto.Image = Image.FromStream(FE, True, True)
-                        If Not IsDBNull(FE) Then
-                            FE.Close()
-                        End If
+                        Try
+                            Me.peFoto.Image = Image.FromStream(FE, True, True)
+                        Finally
+                            If Not IsDBNull(FE) Then
+                                FE.Close()
+                            End If
+                        End Try
                     End If
                 End If
             End If
