@@ -108,10 +108,11 @@ Public Class Man_Familia_SubLinea_Edit
                 ' returns DBNull, which is turned into 0, so a first sub-line is proposed as 1.
                 Secuencia_sublinea = IIf(IsDBNull(TBFamilia.Compute("max(secuencia_sublinea)", "idcategoria='" & Val(Codigo_Categoria) & "' and idlinea='" & Val(Codigo_Linea) & "'")), 0, TBFamilia.Compute("max(secuencia_sublinea)", "idcategoria='" & Val(Codigo_Categoria) & "' and idlinea='" & Val(Codigo_Linea) & "'"))
                 For Each lfila As DataRow In TBFamilia.Select("idcategoria='" & Codigo_Categoria & "' and idlinea='" & Codigo_Linea & "'")
-                    ' Only for this credential and category "1": a max of 1000 or less is prefixed
-                    ' with the first matching row's line sequence, e.g. secuencia_linea 3 and max
-                    ' 5 give 305. If no row matches, the plain max is kept.
-                    If Secuencia_sublinea > 1000 Then
+                    ' Only for this credential and category "1": a max of 1000 or less that does not
+                    ' already carry the line prefix is prefixed with the first matching row's line
+                    ' sequence, e.g. secuencia_linea 3 and max 5 give 305. If no row matches, the
+                    ' plain max is kept.
+                    If Secuencia_sublinea > 1000 Or Secuencia_sublinea >= lfila.Item("secuencia_linea") * 100 Then
                     Else
                         Secuencia_sublinea = lfila.Item("secuencia_linea") * 100 + Secuencia_sublinea
                     End If
@@ -169,7 +170,9 @@ Public Class Man_Familia_SubLinea_Edit
                 Else
                     If My.Computer.FileSystem.FileExists(System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") & _Id_Registro & ".JPG") Then
                         Dim iFile1 As System.IO.FileStream = New System.IO.FileStream(System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") & _Id_Registro & ".JPG", IO.FileMode.Open, IO.FileAccess.Read)
-                        peFoto.Image = System.Drawing.Image.FromStream(iFile1, True, True)
+                        Using imgTmp As System.Drawing.Image = System.Drawing.Image.FromStream(iFile1, True, True)
+                            peFoto.Image = New System.Drawing.Bitmap(imgTmp)
+                        End Using
                         If Not IsDBNull(iFile1) Then
                             iFile1.Close()
                         End If
