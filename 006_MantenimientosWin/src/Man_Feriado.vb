@@ -102,6 +102,7 @@ Public Class Man_Feriado
         Man_Edit.Mes = 0
         Man_Edit.Dia = 0
         Man_Edit.ShowDialog()
+        Man_Edit.Dispose()
 
         ' The list is reloaded however the dialog closed.
         Actualizar()
@@ -118,6 +119,7 @@ Public Class Man_Feriado
                 Man_Edit.Mes = GridView2.GetFocusedRowCellValue("mes")
                 Man_Edit.Dia = GridView2.GetFocusedRowCellValue("dia")
                 Man_Edit.ShowDialog()
+                Man_Edit.Dispose()
 
                 Actualizar()
             Else
@@ -165,6 +167,7 @@ Public Class Man_Feriado
             ' from the focused row.
             Ver_Auditoria.Id_Registro = GridView2.GetFocusedRowCellValue("idauditoria")
             Ver_Auditoria.ShowDialog()
+            Ver_Auditoria.Dispose()
             Actualizar()
         Else
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
