@@ -56,7 +56,7 @@ Public Class Man_Incidente_Ticket
                     ' For modules 22 and 28, each button is visible only when
                     ' UsuarioBL.EsAccesible grants the listed option and access type. Other
                     ' modules keep the designer defaults.
-                    btnNuevoo.Visibility = IIf(UsuarioBL.EsAccesible(5021, Definiciones.eTipoAcceso.Print) = True, 0, 1)
+                    btnNuevoo.Visibility = IIf(UsuarioBL.EsAccesible(5021, Definiciones.eTipoAcceso.Add) = True, 0, 1)
                     btnEditarr.Visibility = IIf(UsuarioBL.EsAccesible(5021, Definiciones.eTipoAcceso.Edit) = True, 0, 1)
                     btnEliminar.Visibility = IIf(UsuarioBL.EsAccesible(5069, Definiciones.eTipoAcceso.Delete) = True, 0, 1)
                     btnAnular.Visibility = IIf(UsuarioBL.EsAccesible(5069, Definiciones.eTipoAcceso.Annul) = True, 0, 1)
