@@ -135,8 +135,11 @@ Public Class Man_Incidente_Ticket_Gastos
         ' for "02" is requested instead; any other code is looked up as itself.
         txtTipoCambio.EditValue = Tipo_Cambio_BL.Obtener_TC_Venta(CStr(IIf(cbMoneda.EditValue = "01", "02", cbMoneda.EditValue)), CDate(deFecha.EditValue))
     End Sub
-    Private Sub cbMoneda_EditValueChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cbMoneda_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles cbMoneda.EditValueChanged
         tipoCambio()
+        ' "01" and "02" share the rate of "02", so the rate may not change: the amounts are
+        ' recalculated for the new currency here.
+        txtImporteTotal_EditValueChanged(sender, e)
     End Sub
 
     Private Sub btnSalir_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSalir.ItemClick
@@ -176,9 +179,8 @@ Public Class Man_Incidente_Ticket_Gastos
             AlertControl1.Show(Me, "Denegado", "Ingrese Importe Total", "Denegado", My.Resources.warning)
             txtImporteTotal.Focus()
             ret = True
-        End If
-        ' CInt rounds the value, so a total such as 0.4 becomes 0 and is rejected as missing.
-        If CInt(txtImporteTotal.EditValue) = 0 Then
+        ' A total of exactly zero is rejected as missing.
+        ElseIf CDec(txtImporteTotal.EditValue) = 0 Then
             AlertControl1.Show(Me, "Denegado", "Ingrese Importe Total", "Denegado", My.Resources.warning)
             txtImporteTotal.Focus()
             ret = True
