@@ -63,7 +63,7 @@ Public Class Man_Incidentes
                     Me.btnAuditoria.Visibility = IIf(TelviZo.BusinessLogic.UsuarioBL.EsAccesible(5021, TelviZo.BusinessEntities.Definiciones.eTipoAcceso.Auditoria) = True, 0, 1)
 
                 Case 28
-                    Me.btnNuevo.Visibility = IIf(TelviZo.BusinessLogic.UsuarioBL.EsAccesible(5069, TelviZo.BusinessEntities.Definiciones.eTipoAcceso.Ver) = True, 0, 1)
+                    Me.btnNuevo.Visibility = IIf(TelviZo.BusinessLogic.UsuarioBL.EsAccesible(5069, TelviZo.BusinessEntities.Definiciones.eTipoAcceso.Crear) = True, 0, 1)
                     Me.btnEditar.Visibility = IIf(TelviZo.BusinessLogic.UsuarioBL.EsAccesible(5069, TelviZo.BusinessEntities.Definiciones.eTipoAcceso.Modificar) = True, 0, 1)
                     Me.btnExportar.Visibility = IIf(TelviZo.BusinessLogic.UsuarioBL.EsAccesible(5069, TelviZo.BusinessEntities.Definiciones.eTipoAcceso.Exportar) = True, 0, 1)
                     Me.btnAuditoria.Visibility = IIf(TelviZo.BusinessLogic.UsuarioBL.EsAccesible(5069, TelviZo.BusinessEntities.Definiciones.eTipoAcceso.Auditoria) = True, 0, 1)
