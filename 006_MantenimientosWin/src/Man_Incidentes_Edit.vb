@@ -92,7 +92,7 @@ Public Class Man_Incidentes_Edit
                 Exit Sub
             End If
 
-            If CDec(txtDiasEstimado.EditValue) = 0 Then
+            If CDec(txtDiasEstimado.EditValue) <= 0 Then
                 AlertControl1.Show(Me, "Denegado", "Ingrese un valor mayor a cero.", "", My.Resources.problema)
                 Exit Sub
             End If
