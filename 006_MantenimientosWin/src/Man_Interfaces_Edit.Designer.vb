@@ -19,8 +19,9 @@ Partial Class Man_Interfaces_Edit
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Man_Interfaces_Edit))
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar3 = New DevExpress.XtraBars.Bar()
         Me.btnGrabar = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
@@ -35,9 +36,9 @@ Partial Class Man_Interfaces_Edit
         Me.RepositoryItemMarqueeProgressBar1 = New DevExpress.XtraEditors.Repository.RepositoryItemMarqueeProgressBar()
         Me.DigitalBackgroundLayerComponent1 = New DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent()
         Me.cmdSalir = New DevExpress.XtraEditors.SimpleButton()
-        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
         Me.txtAbreviado = New DevExpress.XtraEditors.TextEdit()
-        Me.DxValidationProvider1 = New DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider()
+        Me.DxValidationProvider1 = New DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider(Me.components)
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
         Me.txtInterface = New DevExpress.XtraEditors.TextEdit()
         Me.txtCodigo = New DevExpress.XtraEditors.TextEdit()
