@@ -28,7 +28,7 @@ Public Class Man_Localizacion
                     btnEditar.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(5021, BusinessEntities.Definiciones.eTipoAcceso.Editar), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnExportar.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(5021, BusinessEntities.Definiciones.eTipoAcceso.Exportar), BarItemVisibility.Always, BarItemVisibility.Never)
                 Case 28
-                    btnNuevo.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(5069, BusinessEntities.Definiciones.eTipoAcceso.Anular), BarItemVisibility.Always, BarItemVisibility.Never)
+                    btnNuevo.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(5069, BusinessEntities.Definiciones.eTipoAcceso.Nuevo), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnEditar.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(5069, BusinessEntities.Definiciones.eTipoAcceso.Editar), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnExportar.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(5069, BusinessEntities.Definiciones.eTipoAcceso.Exportar), BarItemVisibility.Always, BarItemVisibility.Never)
             End Select
