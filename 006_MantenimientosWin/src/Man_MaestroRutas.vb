@@ -26,7 +26,7 @@ Public Class Man_MaestroRutas
             AlertControl1.Show(Me, "Actualizacion de Registro", "Se actualizó el Mestro de Rutas", "ok", My.Resources.ok)
             Actualizar()
         Catch ex As Exception
-            TelviZo.BusinessLogic.ReposicionesLocalRutas_BL.ActualizaLocalRutas(TB)
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 
