@@ -110,7 +110,7 @@ Public Class Man_Modulo_Comercial
     End Sub
 
     Public Sub Auditoria()
-        If GridView2.GetFocusedRowCellValue("IDAREA") > 0 Then
+        If GridView2.GetFocusedRowCellValue("IDMODULO") > 0 Then
 
             Dim f As New Ver_Auditoria
 
