@@ -138,7 +138,9 @@ Public Class Man_Operadores
         ' The appended suffix makes this a different path from the file GetTempFileName creates.
         ' The .xls extension lets Process.Start open the export with the program registered for
         ' it.
-        Dim fic As String = My.Computer.FileSystem.GetTempFileName.ToString + "_operador.xls"
+        Dim tmp As String = My.Computer.FileSystem.GetTempFileName.ToString
+        My.Computer.FileSystem.DeleteFile(tmp)
+        Dim fic As String = tmp + "_operador.xls"
         GridView2.ExportToXls(fic)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(fic)
