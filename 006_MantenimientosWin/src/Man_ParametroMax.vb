@@ -164,13 +164,13 @@ Public Class Man_ParametroMax
     End Sub
 
     ''' <summary>
-    ''' The question names the focused row, but the loop deletes every checked row.
+    ''' The question gives the number of checked rows, and the loop deletes every checked row.
     ''' </summary>
     Private Sub btnEliminar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEliminar.ItemClick
         Try
             Dim f As New Mensaje_Confirmacion
             f.Titulo = "Pregunta"
-            f.Mensaje = "¿Esta seguro de eliminar el local " & GridView2.GetFocusedRowCellValue("descripcionlocal") & " con el producto " & GridView2.GetFocusedRowCellValue("codigo_producto") & " ?"
+            f.Mensaje = "¿Esta seguro de eliminar los " & TB.Select("ACTIVO=True").Count & " registros marcados?"
             f.ShowDialog()
             If f.Respuesta = True Then
                 ' Delete is allowed only when the Edit permission leaves that button shown.
@@ -187,9 +187,10 @@ Public Class Man_ParametroMax
                 End If
             End If
         Catch ex As Exception
-            ' Any failure lands here. Rows deleted before the failure stay deleted, and the grid
-            ' is not reloaded.
-            AlertControl1.Show(Me, "Denegado", "El registro esta siendo usado", "Denegado", My.Resources.problema)
+            ' Any failure lands here. Rows deleted before the failure stay deleted, so the grid
+            ' is reloaded.
+            AlertControl1.Show(Me, "Denegado", "El registro esta siendo usado", ex.Message, My.Resources.problema)
+            Actualizar()
         End Try
     End Sub
 
@@ -202,11 +203,13 @@ Public Class Man_ParametroMax
             Dim filtro As String = GridView2.ActiveFilterString
             ' Rewrites the grid filter into DataTable.Select syntax. For example,
             ' "StartsWith([codtienda], '01')" becomes "codtienda like '01%'".
+            ' A Contains filter gets a wildcard on both sides.
+            filtro = System.Text.RegularExpressions.Regex.Replace(filtro, "Contains\(\[([^\]]+)\], '", "$1 like '%")
             filtro = filtro.Replace("StartsWith([", "")
             filtro = filtro.Replace("], '", " like '")
             filtro = filtro.Replace("') And ", "%' and ")
             filtro = filtro.Replace("')", "%'")
-            ' A Contains filter is turned into the same like pattern.
+            ' Any Contains prefix left over is dropped.
             If filtro.Contains("Contains([") Then
                 filtro = filtro.Replace("Contains([", " ")
             End If
