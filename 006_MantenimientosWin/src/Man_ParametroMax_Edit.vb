@@ -86,6 +86,7 @@ Public Class Man_ParametroMax_Edit
                 ' the edited fields.
                 BE = ParametroMaximo_BL.Obtener(Id_Local, Codigo_Producto)
                 txtParametroMaximo.EditValue = BE.ParametroMaximo
+                txtParametroMinimo.EditValue = BE.ParametroMinimo
                 cboLocal.EditValue = BE.IdLocal
                 cboProductos.Codigo = BE.Codigo_Producto
             End If
