@@ -135,7 +135,7 @@ Public Class Man_Plantilla
     Sub Exportar()
         ' The temp name keeps the file unique, and the suffix gives the .xls extension that
         ' Process.Start uses to pick the program.
-        Dim strFile As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Plantillas.xls"
+        Dim strFile As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString() & "_Plantillas.xls")
         GridView2.ExportToXls(strFile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(strFile)
