@@ -16,6 +16,8 @@ Imports DevExpress.XtraGrid.Columns
 Partial Public Class Man_Producto
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private filtroConsulta As String = ""
+
     Public Sub Actualizar()
         If (ManProductos = False) Then
             Exit Sub
@@ -68,6 +70,7 @@ Partial Public Class Man_Producto
             btnActualizar.Enabled = False
             btnBuscar.Enabled = False
             btnAuditoria.Enabled = False
+            filtroConsulta = filtroGeneral
             BackgroundWorker1.RunWorkerAsync()
         End If
 
@@ -83,7 +86,7 @@ Partial Public Class Man_Producto
         Msje_Error = ""
 
         Try
-            TB = Producto_BL.Listar_Todos(Filtro, TipoBusqueda, Codigo_Categoria, Codigo_Linea, filtroGeneral, True, "", False, chkStockGlobal.EditValue, Codigo_Marca)
+            TB = Producto_BL.Listar_Todos(Filtro, TipoBusqueda, Codigo_Categoria, Codigo_Linea, filtroConsulta, True, "", False, chkStockGlobal.EditValue, Codigo_Marca)
         Catch ex As Exception
             Msje_Error = ex.Message
         End Try
@@ -98,8 +101,10 @@ Partial Public Class Man_Producto
         btnBuscar.Enabled = True
         btnAuditoria.Enabled = True
         ' The import filter applies to exactly one refresh. It is cleared whether the query
-        ' succeeded or failed.
-        filtroGeneral = ""
+        ' succeeded or failed, unless a new import replaced it while the query ran.
+        If filtroGeneral = filtroConsulta Then
+            filtroGeneral = ""
+        End If
         ' On error the grid is not rebound, so it keeps showing the rows from the last successful
         ' load.
         If Msje_Error <> "" Then
