@@ -265,6 +265,8 @@ Partial Public Class Man_Producto_Edit
                 TBCaracteristicas = Producto_BL.traerCaracteristiasPorProducto("")
                 TBImagenes = Producto_BL.TraerImagenesPorProducto("")
                 TBReceta = Producto_BL.traerReceta("")
+                gcCaracteristicas.DataSource = TBCaracteristicas
+                gcReceta.DataSource = TBReceta
 
 
             End If
@@ -384,19 +386,19 @@ Partial Public Class Man_Producto_Edit
 
         ' The single quote is refused in all three name fields: txtProducto, txtNombreProducto and
         ' txtProducto2.
-        Dim Producto As String = txtProducto.EditValue
+        Dim Producto As String = Convert.ToString(txtProducto.EditValue)
         If Producto.Contains("'") Then
             AlertControl1.Show(Me, "Denegado", "Carácter no valido: " & " ' ", "", My.Resources.problema)
             txtProducto.Focus()
             ret = True
         End If
-        Dim NombreProducto As String = txtNombreProducto.EditValue
+        Dim NombreProducto As String = Convert.ToString(txtNombreProducto.EditValue)
         If NombreProducto.Contains("'") Then
             AlertControl1.Show(Me, "Denegado", "Carácter no valido: " & " ' ", "", My.Resources.problema)
             txtNombreProducto.Focus()
             ret = True
         End If
-        Dim Producto2 As String = txtProducto2.EditValue
+        Dim Producto2 As String = Convert.ToString(txtProducto2.EditValue)
         If Producto2.Contains("'") Then
             AlertControl1.Show(Me, "Denegado", "Carácter no valido: " & " ' ", "", My.Resources.problema)
             txtProducto2.Focus()
@@ -406,15 +408,15 @@ Partial Public Class Man_Producto_Edit
         Dim registro() As DataRow
         ' Reads the chosen category's row to get its flag_categoria_comercial value, which decides
         ' whether the gender check below applies.
-        registro = TB_Categoria.Select("idcategoria = " & cbCategoria.EditValue)
+        registro = TB_Categoria.Select("idcategoria = " & Val(cbCategoria.EditValue))
 
-        If registro(0)("flag_categoria_comercial") = "S" Then
+        If registro.Length > 0 AndAlso registro(0)("flag_categoria_comercial") = "S" Then
             ' For a commercial category, saving is refused while the GENERO characteristic still
             ' holds item 1408.
             Dim reg() As DataRow = TBCaracteristicas.Select("caracteristica='GENERO' And idItem=1408")
             If reg.Length = 1 Then
                 AlertControl1.Show(Me, "Denegado", "Debe ingresar un Genero Valido.", "", My.Resources.problema)
-                XtratabControl1.TabIndex = 3
+                XtratabControl1.SelectedTabPageIndex = 3
                 ret = True
             End If
         End If
@@ -426,7 +428,7 @@ Partial Public Class Man_Producto_Edit
         If registros.Length = 1 Then
             If cboProveedor.Codigo = "0" Then
                 AlertControl1.Show(Me, "Denegado", "Debe ingresar un Proveedor ya que es de TIPO CONSIGNACIÓN.", "", My.Resources.problema)
-                XtratabControl1.TabIndex = 2
+                XtratabControl1.SelectedTabPageIndex = 2
                 ret = True
             End If
         End If
