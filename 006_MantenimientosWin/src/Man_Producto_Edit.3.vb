@@ -122,11 +122,11 @@ Partial Public Class Man_Producto_Edit
             End If
 
             If CredencialSistema = eCredencial.BarCode Then
-                ' The duplicate barcode lookup runs only when the field had a previous non-empty
-                ' value and the new value is not blank.
-                If txtCodBarras.OldEditValue <> "" Then
+                ' The duplicate barcode lookup runs for a new product, or when the field had a
+                ' previous non-empty value, and only when the new value is not blank.
+                If txtCodBarras.OldEditValue <> "" Or _Id_Registro = "" Or _Id_Registro = "-1" Then
                     Dim barcode As String = txtCodBarras.EditValue
-                    If barcode.Trim <> "" Then
+                    If Trim(barcode) <> "" Then
                         ' buscarBarra returns the code of the product that already holds this
                         ' barcode. An empty result means the barcode is free.
                         Dim CodigoRep As String = TelviZo.BusinessLogic.Producto_BL.buscarBarra(txtCodBarras.EditValue)
