@@ -22,7 +22,7 @@ Partial Public Class Man_Producto_Edit
                 Secuencia_Producto = 0
                 'Validar credencial 
 
-                If ((TelviZo.BusinessEntities.General.CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.COMERCIAL_FCX) Or (TelviZo.BusinessEntities.General.CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.COMERCIAL_XCH) And (TelviZo.BusinessEntities.General.CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.RESTAURANT_SMR_VIP)) Then
+                If ((TelviZo.BusinessEntities.General.CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.COMERCIAL_FCX) Or (TelviZo.BusinessEntities.General.CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.COMERCIAL_XCH) Or (TelviZo.BusinessEntities.General.CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.RESTAURANT_SMR_VIP)) Then
                     txtCodigo.EditValue = ""
 
                     ' idcategoria is compared unquoted while idlinea and idsublinea are quoted. If
@@ -143,7 +143,7 @@ Partial Public Class Man_Producto_Edit
                         ' use category, line and sub-line, and all of them end in a 3-digit
                         ' number.
                         If cbCategoria.EditValue = 1 Then
-                            Secuencia_Producto = Producto_BL.Obtener_Codigo_Top("SUBSTRING(codigo_producto,1,5)='" & Format(cbSubLinea.GetColumnValue("secuencia_sublinea"), "00") & "'")
+                            Secuencia_Producto = Producto_BL.Obtener_Codigo_Top("SUBSTRING(codigo_producto,1,2)='" & Format(cbSubLinea.GetColumnValue("secuencia_sublinea"), "00") & "'")
                             txtCodigo.EditValue = Format(cbSubLinea.GetColumnValue("secuencia_sublinea"), "00") & Secuencia_Producto.ToString("000")
                         Else
                             Secuencia_Producto = Producto_BL.Obtener_Codigo_Top("SUBSTRING(codigo_producto,1,1)='" & Format(cbCategoria.GetColumnValue("secuencia_categoria"), "0") & "' AND SUBSTRING(codigo_producto,2,2)='" & Format(cbLinea.GetColumnValue("secuencia_linea"), "00") & "' AND SUBSTRING(codigo_producto,4,2)='" & Format(cbSubLinea.GetColumnValue("secuencia_sublinea"), "00") & "'")
