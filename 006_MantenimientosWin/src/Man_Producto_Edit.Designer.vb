@@ -2224,7 +2224,7 @@ Partial Class Man_Producto_Edit
         Me.txtPVPAmarre.Location = New System.Drawing.Point(122, 62)
         Me.txtPVPAmarre.MenuManager = Me.BarManager1
         Me.txtPVPAmarre.Name = "txtPVPAmarre"
-        Me.txtPVPAmarre.Properties.Mask.EditMask = "p0"
+        Me.txtPVPAmarre.Properties.Mask.EditMask = "n2"
         Me.txtPVPAmarre.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
         Me.txtPVPAmarre.Size = New System.Drawing.Size(60, 22)
         Me.txtPVPAmarre.TabIndex = 0
