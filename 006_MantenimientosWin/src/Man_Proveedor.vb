@@ -58,8 +58,14 @@ Public Class Man_Proveedor
     End Sub
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
+        If BackgroundWorker1.CancellationPending Then
+            e.Cancel = True
+        End If
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed Then
+            Exit Sub
+        End If
         Actualizar_Fin()
     End Sub
     Private Sub btnAuditoria_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAuditoria.ItemClick
