@@ -78,6 +78,7 @@ Partial Public Class Man_Proveedor_Edit
             End If
         Catch ex As Exception
             ' Every failure, including the lookup calls, ends here with the same support message.
+            Buscar_NroDoc = True
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
 
@@ -129,9 +130,9 @@ Partial Public Class Man_Proveedor_Edit
         ' Only the contacts and bank tabs export. On any other tab nothing happens.
         If XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
             Dim StrArchivoTemp As String
-            ' GetTempFileName creates an empty .tmp file, and the suffix makes a second path
-            ' beside it, e.g. "tmp1A2B.tmp_Contactos.xls". The .tmp file stays in the temp folder.
-            StrArchivoTemp = My.Computer.FileSystem.GetTempFileName.ToString + "_Contactos.xls"
+            ' A random name in the temp folder gets the suffix, e.g. "a1b2c3d4.x5y_Contactos.xls".
+            ' No other file is created beside it.
+            StrArchivoTemp = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName() + "_Contactos.xls")
             GridView1.ExportToXls(StrArchivoTemp)
 
             AlertControl1.Show(Me, "Exportar a Excel",
@@ -142,7 +143,7 @@ Partial Public Class Man_Proveedor_Edit
             System.Diagnostics.Process.Start(StrArchivoTemp)
         ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage3 Then
             Dim StrArchivoTemp As String
-            StrArchivoTemp = My.Computer.FileSystem.GetTempFileName.ToString + "_Cuentas.xls"
+            StrArchivoTemp = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName() + "_Cuentas.xls")
             gvBancos.ExportToXls(StrArchivoTemp)
 
             AlertControl1.Show(Me, "Exportar a Excel",
@@ -191,9 +192,8 @@ Partial Public Class Man_Proveedor_Edit
     Public Sub BuscarRucSunat()
         Dim table As New Hashtable
         Try
-            ' A R.U.C has 11 characters. An empty field fails in ToString and lands in the catch
-            ' below.
-            If txtNroDoc.EditValue.ToString.Length <> 11 Then
+            ' A R.U.C has 11 characters. An empty field counts as length zero and is rejected here.
+            If Convert.ToString(txtNroDoc.EditValue).Length <> 11 Then
                 AlertControl1.Show(Me, "Denegado", "Debe ingresar un documento Válido.", "", My.Resources.problema)
                 Return
             End If
