@@ -136,7 +136,9 @@ Public Class Man_Reposiciones_SOQ
     Public Sub Exportar()
         ' GetTempFileName gives a fresh path on every call, so repeated exports do not overwrite
         ' each other. The suffix makes the final file an .xls.
-        Dim filename As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Reposiciones_SOQ.xls"
+        Dim tempfile As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim filename As String = tempfile + "_Reposiciones_SOQ.xls"
+        System.IO.File.Delete(tempfile)
         Me.GridView2.ExportToXls(filename)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' The file opens in whatever program Windows associates with .xls.
