@@ -411,7 +411,7 @@ Partial Class Man_SRI_Autorizacion
         Me.GridColumn12.FieldName = "documento"
         Me.GridColumn12.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.Left
         Me.GridColumn12.Name = "GridColumn12"
-        Me.GridColumn12.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "autorizacion", "Total de registros: {0: #,#0}")})
+        Me.GridColumn12.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "autorizacion", "Total de registros: {0: #,#0}")})
         Me.GridColumn12.Visible = True
         Me.GridColumn12.VisibleIndex = 0
         Me.GridColumn12.Width = 115
