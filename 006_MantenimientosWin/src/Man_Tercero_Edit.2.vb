@@ -195,18 +195,20 @@ Partial Public Class Man_Tercero_Edit
                 BE.Numero_Identidad = txtNroDoc.EditValue
             End If
             BE.Direccion = txtDireccion.EditValue
-            ' Fields not on this form are reset on every save, including updates, so values stored
-            ' earlier for phone, contact, web, e-mail and country are replaced with blanks.
-            BE.Telefono = ""
-            BE.Telefono2 = ""
-            BE.Movil = ""
-            BE.Contacto = ""
-            BE.Flag_Extranjero = "N"
-            BE.Codigo_Pais = 0
-            BE.Referencia = ""
-            BE.Pagina_WEB = ""
-            BE.EMail1 = ""
-            BE.EMail2 = ""
+            ' Fields not on this form start blank for new records. Updates keep the values stored
+            ' earlier for phone, contact, web, e-mail and country.
+            If _Id_Registro = 0 Then
+                BE.Telefono = ""
+                BE.Telefono2 = ""
+                BE.Movil = ""
+                BE.Contacto = ""
+                BE.Flag_Extranjero = "N"
+                BE.Codigo_Pais = 0
+                BE.Referencia = ""
+                BE.Pagina_WEB = ""
+                BE.EMail1 = ""
+                BE.EMail2 = ""
+            End If
             BE.Flag_Multiple = Flag_Multiple
             ' Every save marks the record as not sent.
             BE.Flag_Enviado = "N"
