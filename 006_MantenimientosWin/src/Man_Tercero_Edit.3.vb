@@ -61,6 +61,7 @@ Partial Public Class Man_Tercero_Edit
                 End If
             End If
         Catch ex As Exception
+            Buscar_NroDoc = True
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
