@@ -327,7 +327,7 @@ Partial Class Man_Tipo_Doc
         Me.ubicacion_tipo.Caption = "Tipo"
         Me.ubicacion_tipo.FieldName = "ubicacion_tipo"
         Me.ubicacion_tipo.Name = "ubicacion_tipo"
-        Me.ubicacion_tipo.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "codigo_marca", "Total de registros: {0: #,#0}")})
+        Me.ubicacion_tipo.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "ubicacion_tipo", "Total de registros: {0: #,#0}")})
         Me.ubicacion_tipo.Visible = True
         Me.ubicacion_tipo.VisibleIndex = 1
         Me.ubicacion_tipo.Width = 125
