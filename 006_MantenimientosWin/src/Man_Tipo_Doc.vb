@@ -109,7 +109,9 @@ Public Class Man_Tipo_Doc
     Sub Exportar()
         ' A fresh temp name plus the suffix gives each export its own file, e.g.
         ' "tmp3F.tmp_Ubicacion_Tipo.xls".
-        Dim nombre_temp As String = My.Computer.FileSystem.GetTempFileName().ToString + "_Ubicacion_Tipo.xls"
+        Dim archivo_vacio As String = My.Computer.FileSystem.GetTempFileName()
+        Dim nombre_temp As String = archivo_vacio + "_Ubicacion_Tipo.xls"
+        My.Computer.FileSystem.DeleteFile(archivo_vacio)
         GridView2.ExportToXls(nombre_temp)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(nombre_temp)
