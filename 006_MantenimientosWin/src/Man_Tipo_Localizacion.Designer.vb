@@ -369,7 +369,7 @@ Partial Class Man_Tipo_Localizacion
         Me.DESNIVEL.Caption = "Nivel"
         Me.DESNIVEL.FieldName = "DESNIVEL"
         Me.DESNIVEL.Name = "DESNIVEL"
-        Me.DESNIVEL.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "idincidente", "Total de registros: {0: #,#0}")})
+        Me.DESNIVEL.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "IDTIPO_LOCALIZACION", "Total de registros: {0: #,#0}")})
         Me.DESNIVEL.Visible = True
         Me.DESNIVEL.VisibleIndex = 2
         Me.DESNIVEL.Width = 125
