@@ -42,6 +42,7 @@ Public Class Man_Trabajador
         Actualizar_Inicio()
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Return
         Actualizar_Fin()
     End Sub
     Private Sub btnAuditoria_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAuditoria.ItemClick
@@ -126,6 +127,7 @@ Public Class Man_Trabajador
         ' 0 marks a new worker, since Editar only passes a positive idpersona.
         Registro.Id_Registro = 0
         Registro.ShowDialog()
+        Registro.Dispose()
         ' The list is reloaded however the dialog was closed.
         Actualizar()
     End Sub
@@ -137,6 +139,7 @@ Public Class Man_Trabajador
             Dim Registro As New Man_Trabajador_Edit
             Registro.Id_Registro = GridView1.GetFocusedRowCellValue("idpersona")
             Registro.ShowDialog()
+            Registro.Dispose()
             Actualizar()
         Else
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
@@ -158,6 +161,7 @@ Public Class Man_Trabajador
                 Dim Registro As New Ver_Auditoria
                 Registro.Id_Registro = GridView1.GetFocusedRowCellValue("idauditoria")
                 Registro.ShowDialog()
+                Registro.Dispose()
                 Actualizar()
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
