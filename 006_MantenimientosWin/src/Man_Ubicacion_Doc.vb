@@ -115,7 +115,9 @@ Public Class Man_Ubicacion_Doc
         ' The suffix turns the unique temporary name into a path ending in .xls, for example
         ' "tmp3F2A.tmp_Archivo_Ubicacion.xls", so each export gets its own file and the shell
         ' opens it with the spreadsheet program.
-        Dim pempath As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Archivo_Ubicacion.xls"
+        Dim tempBase As String = My.Computer.FileSystem.GetTempFileName.ToString
+        My.Computer.FileSystem.DeleteFile(tempBase)
+        Dim pempath As String = tempBase & "_Archivo_Ubicacion.xls"
         GridView2.ExportToXls(pempath)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with the program Windows associates with .xls, after the alert has been
