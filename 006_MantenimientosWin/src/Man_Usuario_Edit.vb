@@ -58,7 +58,9 @@ Public Class Man_Usuario_Edit
     Public Sub Exportar()
         ' Appending a suffix to the temp file name gives a new path, so the export never
         ' overwrites that temp file.
-        Dim _ArchivoExcel As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Usuario_Grupos.xls"
+        Dim _Temporal As String = My.Computer.FileSystem.GetTempFileName.ToString
+        My.Computer.FileSystem.DeleteFile(_Temporal)
+        Dim _ArchivoExcel As String = _Temporal & "_Usuario_Grupos.xls"
         GridView2.ExportToXls((_ArchivoExcel))
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(_ArchivoExcel)
