@@ -97,6 +97,7 @@ Public Class Man_Zona
         F_Edit.Id_Registro = 0
         F_Edit.TBZonas = TB
         F_Edit.ShowDialog()
+        F_Edit.Dispose()
         ' The list is reloaded after the dialog closes, whatever the user did in it.
         Actualizar()
     End Sub 'Nuevo
@@ -124,10 +125,12 @@ Public Class Man_Zona
         'Exporta todo al Documento de Excel
         Dim NombreArchivo As String
         ' GetTempFileName creates an empty .tmp file. The suffix makes a separate name, so that
-        ' file stays behind. The .xls ending lets Process.Start open the export in the associated
+        ' file is removed once the export is written. The .xls ending lets Process.Start open the export in the associated
         ' program.
-        NombreArchivo = My.Computer.FileSystem.GetTempFileName().ToString & "_Zona" & ".xls"
+        Dim ArchivoTemporal As String = My.Computer.FileSystem.GetTempFileName().ToString
+        NombreArchivo = ArchivoTemporal & "_Zona" & ".xls"
         GridView2.ExportToXls(NombreArchivo)
+        My.Computer.FileSystem.DeleteFile(ArchivoTemporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(NombreArchivo)
     End Sub 'Exportar a Excel
