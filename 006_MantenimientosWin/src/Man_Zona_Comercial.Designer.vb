@@ -327,7 +327,7 @@ Partial Class Man_Zona_Comercial
         Me.zona.Caption = "zona"
         Me.zona.FieldName = "zona"
         Me.zona.Name = "zona"
-        Me.zona.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "codigo_marca", "Total de registros: {0: #,#0}")})
+        Me.zona.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "zona", "Total de registros: {0: #,#0}")})
         Me.zona.Visible = True
         Me.zona.VisibleIndex = 1
         Me.zona.Width = 125
