@@ -60,7 +60,7 @@ Public Class Man_Zona_Comercial
             ' New, Edit and Export shown, Audit hidden.
             Select Case Idmodulo
                 Case 22
-                    btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.ZonasAddNew, Definiciones.eTipoAcceso.AgregarNuevo), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
+                    btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.ZonasAddNew, Definiciones.eTipoAcceso.AddNew), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
                     btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.ZonasAddNew, Definiciones.eTipoAcceso.Write), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
                     btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.ZonasAddNew, Definiciones.eTipoAcceso.Export), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
                     btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.ZonasAddNew, Definiciones.eTipoAcceso.ConsultarAuditoria), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
