@@ -259,7 +259,7 @@ Partial Class Man_Zona_Comercial_Edit
         Me.txtZona.Size = New System.Drawing.Size(483, 24)
         Me.txtZona.TabIndex = 0
         ConditionValidationRule1.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
-        ConditionValidationRule1.ErrorText = "Ingrese la Marca"
+        ConditionValidationRule1.ErrorText = "Ingrese la Descripción de la Zona"
         Me.DxValidationProvider1.SetValidationRule(Me.txtZona, ConditionValidationRule1)
         '
         'LabelControl9
