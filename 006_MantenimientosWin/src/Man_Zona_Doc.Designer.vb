@@ -327,7 +327,7 @@ Partial Class Man_Zona_Doc
         Me.ubicacion_zona.Caption = "zona"
         Me.ubicacion_zona.FieldName = "ubicacion_zona"
         Me.ubicacion_zona.Name = "ubicacion_zona"
-        Me.ubicacion_zona.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "codigo_marca", "Total de registros: {0: #,#0}")})
+        Me.ubicacion_zona.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "ubicacion_zona", "Total de registros: {0: #,#0}")})
         Me.ubicacion_zona.Visible = True
         Me.ubicacion_zona.VisibleIndex = 1
         Me.ubicacion_zona.Width = 125
