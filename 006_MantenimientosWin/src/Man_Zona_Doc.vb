@@ -105,7 +105,7 @@ Public Class Man_Zona_Doc
         Dim path As String
         ' The temporary name plus the suffix gives each export its own file, so earlier exports
         ' are not overwritten.
-        path = My.Computer.FileSystem.GetTempFileName.ToString & "_Ubicacion_Zona.xls"
+        path = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_Ubicacion_Zona.xls"
         GridView2.ExportToXls(path)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(path)
