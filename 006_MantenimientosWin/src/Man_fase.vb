@@ -105,6 +105,7 @@ Public Class Man_fase
         ' one after the dialog closes.
         oForm.TBFases = TB
         oForm.ShowDialog()
+        oForm.Dispose()
         Actualizar()
     End Sub
     Public Sub Editar()
