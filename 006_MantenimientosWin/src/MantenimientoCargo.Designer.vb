@@ -305,7 +305,7 @@ Partial Class MantenimientoCargo
         Me.Cargo.Caption = "Cargo"
         Me.Cargo.FieldName = "CARGO"
         Me.Cargo.Name = "Cargo"
-        Me.Cargo.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "codigo_marca", "Total de registros: {0: #,#0}")})
+        Me.Cargo.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "CARGO", "Total de registros: {0: #,#0}")})
         Me.Cargo.Visible = True
         Me.Cargo.VisibleIndex = 1
         Me.Cargo.Width = 125
