@@ -305,7 +305,7 @@ Partial Class MantenimientoDivision
         Me.Division.Caption = "Division"
         Me.Division.FieldName = "DIVISION"
         Me.Division.Name = "Division"
-        Me.Division.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "codigo_marca", "Total de registros: {0: #,#0}")})
+        Me.Division.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "DIVISION", "Total de registros: {0: #,#0}")})
         Me.Division.Visible = True
         Me.Division.VisibleIndex = 1
         Me.Division.Width = 125
