@@ -54,6 +54,7 @@ Public Class MantenimientoDivision
         ' loaded table to TB.
         frm.TBDivision = TB
         frm.ShowDialog()
+        frm.Dispose()
         Actualizar()
     End Sub
     Public Sub Editar()
@@ -67,6 +68,7 @@ Public Class MantenimientoDivision
                 frm.Id_Registro = GridView2.GetFocusedRowCellValue("IDDIVISION")
                 frm.TBDivision = TB
                 frm.ShowDialog()
+                frm.Dispose()
                 Actualizar()
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
@@ -77,10 +79,12 @@ Public Class MantenimientoDivision
         ' GetTempFileName already creates an empty file, so the suffix makes a second, distinct
         ' path. For example, "tmpA1.tmp" becomes "tmpA1.tmp_Division.xls", which Process.Start
         ' then opens with the program registered for .xls.
-        Dim ArchivoTemp As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Division.xls"
+        Dim ArchivoBase As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim ArchivoTemp As String = ArchivoBase & "_Division.xls"
         GridView2.ExportToXls(ArchivoTemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(ArchivoTemp)
+        My.Computer.FileSystem.DeleteFile(ArchivoBase)
     End Sub
 
 
@@ -89,6 +93,7 @@ Public Class MantenimientoDivision
             Dim frm As New Ver_Auditoria
             frm.Id_Registro = GridView2.GetFocusedRowCellValue("idauditoria")
             frm.ShowDialog()
+            frm.Dispose()
             Actualizar()
         Else
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
