@@ -160,6 +160,10 @@ Public Class Maquinarias
 
     Public Sub anular()
         Try
+            If Not (gvMaquinarias.GetFocusedRowCellValue("idmaquinaria") > 0) Then
+                AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
+                Exit Sub
+            End If
             Dim msg As New Mensaje_Confirmacion
             msg.Titulo = "Pregunta"
             msg.Mensaje = "¿Esta seguro de eliminar la Maquina seleccionada?"
