@@ -105,7 +105,7 @@ Public Class MarcasVehiculo
         ' On error the grid keeps the last loaded data, and msg_error is cleared so the next load
         ' is not reported as failed.
         If Not msg_error = "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
+            AlertControl1.Show(Me, "Error", msg_error, "", My.Resources.problema)
             msg_error = ""
             Exit Sub
         End If
