@@ -61,11 +61,11 @@ Public Class MensajeSimpleCuadroImput
     End Sub
 
     ''' <summary>
-    ''' KeyPreview is on, so Enter reaches this handler from any control and accepts without the
-    ''' non-empty check that btnSi applies.
+    ''' KeyPreview is on, so Enter reaches this handler from any control and accepts with the
+    ''' same non-empty check that btnSi applies.
     ''' </summary>
     Private Sub Tran_VentaRapida_MensajeConfirmacion_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyData = Keys.Enter Then
+        If e.KeyData = Keys.Enter AndAlso Me.txtObs.Text <> "" Then
             Aceptar(True)
         End If
     End Sub
