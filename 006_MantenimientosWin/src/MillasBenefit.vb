@@ -11,6 +11,8 @@ Public Class MillasBenefit
     Dim TB As New DataTable
     Dim msg_error As String
     Dim BL As New Documento_Transaccion_BL
+    Dim fechaInicioTexto As String
+    Dim fechaFinTexto As String
 
     Public Sub inicio()
         ' The default range runs from the first of the current month to today, e.g. 1 Mar to 17
@@ -37,6 +39,8 @@ Public Class MillasBenefit
         bloqueaBotones(False)
         ' RunWorkerAsync throws if the worker is still busy. bloqueaBotones(False) above disables
         ' the search and refresh buttons so a second run cannot start.
+        fechaInicioTexto = deFechaInicio.Text
+        fechaFinTexto = deFechaFin.Text
         hiloDatos.RunWorkerAsync()
     End Sub
 
@@ -61,7 +65,7 @@ Public Class MillasBenefit
         Try
             ' Runs on the worker thread. Errors are only stored here and shown later by
             ' actualizar_fin on the UI thread. On failure TB keeps the previous result.
-            TB = Documento_Transaccion_BL.ListaMillasBenefit(deFechaInicio.Text, deFechaFin.Text)
+            TB = Documento_Transaccion_BL.ListaMillasBenefit(fechaInicioTexto, fechaFinTexto)
         Catch ex As Exception
             msg_error = ex.Message
         End Try
