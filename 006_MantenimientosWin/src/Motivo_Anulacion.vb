@@ -50,8 +50,10 @@ Public Class Motivo_Anulacion
         If Configuration.ConfigurationManager.AppSettings("flag_touch_panel") Then
 
         Else
-            If Me.cbMotivoAnulacion.EditValue <> Nothing Then
-                Me.cbMotivoAnulacion.EditValue = Me.MotivoAnulacion
+            If Me.MotivoAnulacion <> Nothing Then
+                ' The preset is the reason's text, as Grabar stores it, so the code shown with that
+                ' text is selected.
+                Me.cbMotivoAnulacion.EditValue = Me.cbMotivoAnulacion.Properties.GetKeyValueByDisplayText(Me.MotivoAnulacion)
             End If
             Me.cbMotivoAnulacion.Visible = True
             Me.cbMotivoAnulacion.Focus()
