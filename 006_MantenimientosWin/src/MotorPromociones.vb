@@ -28,7 +28,7 @@ Public Class MotorPromociones
         ' up to the 10th at 23:59 are selected, and rows already in status "N" are left out.
         Dim dtPromocionesActualizar As IEnumerable(Of DataRow) = From dtPromo In TB
                                                                  Where (dtPromo.Field(Of Date?)("FECHA_FIN").HasValue _
-                                                                 AndAlso dtPromo.Field(Of Date)("FECHA_FIN") < (Date.Today.AddDays(1).ToString("dd/MM/yyyy")) _
+                                                                 AndAlso dtPromo.Field(Of Date)("FECHA_FIN") < Date.Today.AddDays(1) _
                                                                  AndAlso dtPromo.Field(Of String)("CODIGO_ESTADO") <> "N")
                                                                  Select dtPromo
         Dim tbActualizar As DataTable = New DataTable
@@ -69,7 +69,7 @@ Public Class MotorPromociones
 
     Public Sub Anular()
         ' Rules in status "05" cannot be voided.
-        If gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
+        If gvPrincipal.GetFocusedRowCellValue("IDMOTOR") <> Nothing AndAlso gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
             Dim frm As New Mensaje_Confirmacion
             frm.Titulo = "Pregunta"
             frm.Mensaje = "¿Esta seguro de anular la promoción " & gvPrincipal.GetFocusedRowCellValue("DESCRIPCION") & "?"
