@@ -82,6 +82,7 @@ Partial Public Class MotorPromocionesEdit
                 newId = newId + 1
                 Dim fila As DataRow
                 If InStr(cbTipoPromocion.Properties.GetDisplayText(cbTipoPromocion.EditValue), "Descuento Combos 2") > 0 Then
+                    If TBCombo.Select("CODIGO_PRODUCTO1='" & tr("CODIGO_PRODUCTO1") & "' and CODIGO_PRODUCTO2='" & tr("CODIGO_PRODUCTO2") & "'").Length > 0 Then Continue For
                     ' Each code must resolve through Producto_BL.ObtenerLight. On the first
                     ' unknown code, Exit For stops the whole import. Rows already appended stay,
                     ' while this row and all later ones are not added.
@@ -99,6 +100,7 @@ Partial Public Class MotorPromocionesEdit
                     ' empty strings for unused slots, 0, offer price, True.
                     fila = TBCombo.Rows.Add(Id, newId, tr("CODIGO_PRODUCTO1"), tr("CODIGO_PRODUCTO2"), "", "", 0, tr("PRECIO_OFERTA"), True)
                 ElseIf InStr(cbTipoPromocion.Properties.GetDisplayText(cbTipoPromocion.EditValue), "Descuento Combos 3") > 0 Then
+                    If TBCombo.Select("CODIGO_PRODUCTO1='" & tr("CODIGO_PRODUCTO1") & "' and CODIGO_PRODUCTO2='" & tr("CODIGO_PRODUCTO2") & "' and CODIGO_PRODUCTO3='" & tr("CODIGO_PRODUCTO3") & "'").Length > 0 Then Continue For
                     Dim PRODUCTO = Producto_BL.ObtenerLight(tr("CODIGO_PRODUCTO1"))
                     If IsNothing(PRODUCTO.Producto) Then
                         AlertControl1.Show(Me, "Advertencia", "El Codigo " & tr("CODIGO_PRODUCTO1") & " Ingresado no es Correcto, Volver a ingresar correctamente ", "VOLVER A INGRESAR", My.Resources.warning)
@@ -116,6 +118,7 @@ Partial Public Class MotorPromocionesEdit
                     End If
                     fila = TBCombo.Rows.Add(Id, newId, tr("CODIGO_PRODUCTO1"), tr("CODIGO_PRODUCTO2"), tr("CODIGO_PRODUCTO3"), "", 0, tr("PRECIO_OFERTA"), True)
                 ElseIf InStr(cbTipoPromocion.Properties.GetDisplayText(cbTipoPromocion.EditValue), "Descuento Combos 4") > 0 Then
+                    If TBCombo.Select("CODIGO_PRODUCTO1='" & tr("CODIGO_PRODUCTO1") & "' and CODIGO_PRODUCTO2='" & tr("CODIGO_PRODUCTO2") & "' and CODIGO_PRODUCTO3='" & tr("CODIGO_PRODUCTO3") & "' and CODIGO_PRODUCTO4='" & tr("CODIGO_PRODUCTO4") & "'").Length > 0 Then Continue For
                     Dim PRODUCTO = Producto_BL.ObtenerLight(tr("CODIGO_PRODUCTO1"))
                     If IsNothing(PRODUCTO.Producto) Then
                         AlertControl1.Show(Me, "Advertencia", "El Codigo " & tr("CODIGO_PRODUCTO1") & " Ingresado no es Correcto, Volver a ingresar correctamente ", "VOLVER A INGRESAR", My.Resources.warning)
