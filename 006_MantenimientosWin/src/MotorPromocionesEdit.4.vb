@@ -52,31 +52,31 @@ Partial Public Class MotorPromocionesEdit
         If Not IsNothing(Pa) Then
 
 
-            chkFlagTipoProducto.EditValue = IIf(IsNothing(Pa("FLAG_TIPOCOMPRA")), "N", Pa("FLAG_TIPOCOMPRA"))
-            chkFlag2doProducto.EditValue = IIf(IsNothing(Pa("FLAG_2DO_PRODUCTO")), "N", Pa("FLAG_2DO_PRODUCTO"))
-            chkListaProductos2.EditValue = IIf(IsNothing(Pa("FLAG_LISTA_PRODUCTOS2")), "N", Pa("FLAG_LISTA_PRODUCTOS2"))
-            chkFlagCategorias2.EditValue = IIf(IsNothing(Pa("FLAG_CATEGORIAS2")), "N", Pa("FLAG_CATEGORIAS2"))
-            chkFlagProductoGratis.EditValue = IIf(IsNothing(Pa("FLAG_GRATIS")), "N", Pa("FLAG_GRATIS"))
-            chkFlagValeGenerico.EditValue = IIf(IsNothing(Pa("FLAG_VALE_GENERICO")), "N", Pa("FLAG_VALE_GENERICO"))
-            chkFlagValeAutomatico.EditValue = IIf(IsNothing(Pa("FLAG_VALE_AUTO")), "N", Pa("FLAG_VALE_AUTO"))
-            txtCodigoValeGenerico.EditValue = IIf(IsNothing(Pa("CODIGO_VALE_GENERICO")), "", Pa("CODIGO_VALE_GENERICO"))
-            chkReferencial.EditValue = IIf(IsNothing(Pa("FLAG_REFERENCIAL")), "N", Pa("FLAG_REFERENCIAL"))
+            chkFlagTipoProducto.EditValue = IIf(IsDBNull(Pa("FLAG_TIPOCOMPRA")), "N", Pa("FLAG_TIPOCOMPRA"))
+            chkFlag2doProducto.EditValue = IIf(IsDBNull(Pa("FLAG_2DO_PRODUCTO")), "N", Pa("FLAG_2DO_PRODUCTO"))
+            chkListaProductos2.EditValue = IIf(IsDBNull(Pa("FLAG_LISTA_PRODUCTOS2")), "N", Pa("FLAG_LISTA_PRODUCTOS2"))
+            chkFlagCategorias2.EditValue = IIf(IsDBNull(Pa("FLAG_CATEGORIAS2")), "N", Pa("FLAG_CATEGORIAS2"))
+            chkFlagProductoGratis.EditValue = IIf(IsDBNull(Pa("FLAG_GRATIS")), "N", Pa("FLAG_GRATIS"))
+            chkFlagValeGenerico.EditValue = IIf(IsDBNull(Pa("FLAG_VALE_GENERICO")), "N", Pa("FLAG_VALE_GENERICO"))
+            chkFlagValeAutomatico.EditValue = IIf(IsDBNull(Pa("FLAG_VALE_AUTO")), "N", Pa("FLAG_VALE_AUTO"))
+            txtCodigoValeGenerico.EditValue = IIf(IsDBNull(Pa("CODIGO_VALE_GENERICO")), "", Pa("CODIGO_VALE_GENERICO"))
+            chkReferencial.EditValue = IIf(IsDBNull(Pa("FLAG_REFERENCIAL")), "N", Pa("FLAG_REFERENCIAL"))
             ' Needed below to fetch the characteristics that belong to this parameter row.
             PARAMETRO_ID = Pa("IDMOTOR_PARAMETRO")
 
             ' The product-list box is checked when either list flag is "S". It is never cleared
             ' here.
-            If Pa("FLAG_LISTA_NEGRA") = "S" Or Pa("FLAG_LISTA_PRODUCTOS") = "S" Then
+            If Pa("FLAG_LISTA_NEGRA").ToString() = "S" Or Pa("FLAG_LISTA_PRODUCTOS").ToString() = "S" Then
                 chkListaProductos.Checked = True
             End If
 
-            If Pa("FLAG_LISTA_PRODUCTOS") = "N" Then
+            If If(IsDBNull(Pa("FLAG_LISTA_PRODUCTOS")), "N", Pa("FLAG_LISTA_PRODUCTOS").ToString()) = "N" Then
                 rbBlanca.Checked = False
             Else
                 rbBlanca.Checked = True
             End If
 
-            If Pa("FLAG_LISTA_NEGRA") = "N" Then
+            If If(IsDBNull(Pa("FLAG_LISTA_NEGRA")), "N", Pa("FLAG_LISTA_NEGRA").ToString()) = "N" Then
                 rbNegra.Checked = False
             Else
                 rbNegra.Checked = True
@@ -85,11 +85,11 @@ Partial Public Class MotorPromocionesEdit
             ' Two different columns: FLAG_TIPOCOMPRA turns the purchase-type filter on, and
             ' FLAG_TIPO_COMPRA picks its kind. "N" in the second selects the black list, and any
             ' other value selects the white list.
-            If Pa("FLAG_TIPOCOMPRA") = "N" Then
+            If If(IsDBNull(Pa("FLAG_TIPOCOMPRA")), "N", Pa("FLAG_TIPOCOMPRA").ToString()) = "N" Then
                 rbNegraTipoCompra.Checked = False
                 rbBlancaTipoCompra.Checked = False
             Else
-                If Pa("FLAG_TIPO_COMPRA") = "N" Then
+                If Pa("FLAG_TIPO_COMPRA").ToString() = "N" Then
                     rbNegraTipoCompra.Checked = True
                     rbBlancaTipoCompra.Checked = False
                 Else
@@ -101,7 +101,7 @@ Partial Public Class MotorPromocionesEdit
             ' One column holds the price mode: "N" for none, "L" for price list, "O" for offer.
             ' Any other value leaves both boxes as they were, and "L" or "O" sets only its own
             ' box.
-            If Pa("FLAG_LISTA_PRECIO_OFERTA") = "N" Then
+            If If(IsDBNull(Pa("FLAG_LISTA_PRECIO_OFERTA")), "N", Pa("FLAG_LISTA_PRECIO_OFERTA").ToString()) = "N" Then
                 chkFlagListaPrecio.EditValue = "N"
                 chkFlagPrecioOferta.EditValue = "N"
             Else
@@ -114,15 +114,15 @@ Partial Public Class MotorPromocionesEdit
                 End If
             End If
 
-            chkFlagCategorias.EditValue = IIf(IsNothing(Pa("FLAG_CATEGORIAS")), "N", Pa("FLAG_CATEGORIAS"))
-            chkFlagTemporadas.EditValue = IIf(IsNothing(Pa("FLAG_TEMPORADAS")), "N", Pa("FLAG_TEMPORADAS"))
-            chkFlagAcumulaPuntos.EditValue = IIf(IsNothing(Pa("FLAG_ACUMULA_PUNTOS")), "N", Pa("FLAG_ACUMULA_PUNTOS"))
-            chkFlagDNI.EditValue = IIf(IsNothing(Pa("FLAG_DNI")), "N", Pa("FLAG_DNI"))
-            chkFlagConvenios.EditValue = IIf(IsNothing(Pa("FLAG_CONVENIOS")), "N", Pa("FLAG_CONVENIOS"))
-            chkFlagGlobal.EditValue = IIf(IsNothing(Pa("FLAG_GLOBAL")), "N", Pa("FLAG_GLOBAL"))
-            chkFlagCombos.EditValue = IIf(IsNothing(Pa("FLAG_COMBO")), "N", Pa("FLAG_COMBO"))
-            chkFlagManual.EditValue = IIf(IsNothing(Pa("FLAG_MANUAL")), "N", Pa("FLAG_MANUAL"))
-            chkFlagMarca.EditValue = IIf(IsNothing(Pa("FLAG_MARCA")), "N", Pa("FLAG_MARCA"))
+            chkFlagCategorias.EditValue = IIf(IsDBNull(Pa("FLAG_CATEGORIAS")), "N", Pa("FLAG_CATEGORIAS"))
+            chkFlagTemporadas.EditValue = IIf(IsDBNull(Pa("FLAG_TEMPORADAS")), "N", Pa("FLAG_TEMPORADAS"))
+            chkFlagAcumulaPuntos.EditValue = IIf(IsDBNull(Pa("FLAG_ACUMULA_PUNTOS")), "N", Pa("FLAG_ACUMULA_PUNTOS"))
+            chkFlagDNI.EditValue = IIf(IsDBNull(Pa("FLAG_DNI")), "N", Pa("FLAG_DNI"))
+            chkFlagConvenios.EditValue = IIf(IsDBNull(Pa("FLAG_CONVENIOS")), "N", Pa("FLAG_CONVENIOS"))
+            chkFlagGlobal.EditValue = IIf(IsDBNull(Pa("FLAG_GLOBAL")), "N", Pa("FLAG_GLOBAL"))
+            chkFlagCombos.EditValue = IIf(IsDBNull(Pa("FLAG_COMBO")), "N", Pa("FLAG_COMBO"))
+            chkFlagManual.EditValue = IIf(IsDBNull(Pa("FLAG_MANUAL")), "N", Pa("FLAG_MANUAL"))
+            chkFlagMarca.EditValue = IIf(IsDBNull(Pa("FLAG_MARCA")), "N", Pa("FLAG_MARCA"))
 
 
             ' Must run after the flags above are loaded because it reads chkFlagGlobal. Disabling
