@@ -88,7 +88,7 @@ Partial Public Class MotorPromocionesEdit
             Return True
         End If
 
-        If chkFlagTipoProducto.Checked = True Then
+        If chkFlagTipoProducto.Checked = False Then
             If rbBlanca.Checked = False Then
                 resultado = String.Empty
                 If rbNegra.Checked = True Then
