@@ -20,7 +20,7 @@ Partial Public Class MotorPromocionesEdit
     '------------------------------------------------------------------------    
     Private Sub btnImportarProdListaNegra_Click(sender As Object, e As EventArgs) Handles btnImportarProdListaNegra.Click
 
-        Dim ImportarForm As New MotorPromocionesImportar
+        Using ImportarForm As New MotorPromocionesImportar
 
         ImportarForm.Entity = "Producto"
         ImportarForm.ShowDialog()
@@ -53,6 +53,8 @@ Partial Public Class MotorPromocionesEdit
             TBProductosLN.AcceptChanges()
 
         End If
+
+        End Using
 
     End Sub
 
