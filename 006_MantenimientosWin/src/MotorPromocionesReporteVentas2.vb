@@ -33,6 +33,8 @@ Public Class MotorPromocionesReporteVentas2
 
         If IsNothing(cboMarca.EditValue) And IsNothing(cboSucursal.EditValue) Then
             AlertControl1.Show(Me, "Error", "Debe seleccionar un parametro de busqueda", msg_error, My.Resources.problema)
+        ElseIf hiloDatos.IsBusy Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", "", My.Resources.problema)
         Else
             beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             hiloDatos.RunWorkerAsync()
@@ -45,7 +47,7 @@ Public Class MotorPromocionesReporteVentas2
             Dim PARSQL As String = ""
             ' Style 23 cuts FECHA_CREACION to yyyy-mm-dd, so time of day is ignored and the end
             ' date is inclusive.
-            PARSQL += " and CONVERT(CHAR(10), FECHA_CREACION, 23) between convert(date,'" & deFechaInicio.EditValue & "')  and convert(date,CONVERT(CHAR(10),  '" & deFechaFin.EditValue & "', 23)) "
+            PARSQL += " and CONVERT(CHAR(10), FECHA_CREACION, 23) between convert(date,'" & CDate(deFechaInicio.EditValue).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "')  and convert(date,CONVERT(CHAR(10),  '" & CDate(deFechaFin.EditValue).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', 23)) "
 
             ' An empty string means no brand is checked, so no brand filter is added.
             If cboMarca.EditValue <> "" Then
