@@ -52,6 +52,7 @@ Public Class MotorPromocionesReporteVentasManuales
 
     Sub Actualizar()
 
+        If hiloDatos.IsBusy Then Exit Sub
         beProgreso.Visibility = BarItemVisibility.Always
         ' BackgroundWorker refuses a second start while a load is still running.
         hiloDatos.RunWorkerAsync()
