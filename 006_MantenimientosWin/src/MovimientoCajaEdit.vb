@@ -127,9 +127,11 @@ Public Class MovimientoCajaEdit
                 BE = Movimiento_Cuenta_Banco_BL.Obtener_Cabecera(Codigo_Banco, Cuenta_Banco, _Id_Registro)
                 deFecha.EditValue = BE.Fecha
                 txtGlosa.EditValue = BE.Descripcion
-                ' Only "I" selects the first option and anything else selects Egreso. Since Fondo
-                ' Caja is saved as "I", it reopens here as Ingreso.
-                If BE.Ingreso_Egreso = "I" Then
+                ' Fondo Caja is saved as "I" with concept "07", so the concept is checked first.
+                ' Otherwise "I" selects the first option and anything else selects Egreso.
+                If BE.Codigo_Concepto_Movimiento = "07" Then
+                    rgTipoMov.EditValue = "FC"
+                ElseIf BE.Ingreso_Egreso = "I" Then
                     rgTipoMov.SelectedIndex = 0
                 Else
                     rgTipoMov.SelectedIndex = 1
@@ -158,7 +160,7 @@ Public Class MovimientoCajaEdit
                 txtCuenta.Enabled = False
                 btnGrabar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             Else
-                cbCaja.Enabled = True
+                cbCaja.Enabled = (_Id_Registro = 0)
                 deFecha.Enabled = True
                 txtTipoCambio.Enabled = True
                 txtGlosa.Enabled = True
