@@ -150,14 +150,19 @@ Public Class MovimientosConSaldoCero
     Private Sub btnRecalcular_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecalcular.ItemClick
         recalcular()
     End Sub
+    Dim filasRecalcular As New List(Of Object())
     Public Sub recalcular()
         ' Only one recalculation runs at a time. A second click while it is running is ignored.
-        If BackgroundWorker1.IsBusy Then Exit Sub
+        If BackgroundWorker1.IsBusy OrElse hiloDatos.IsBusy Then Exit Sub
         If Util.confirmacion("Pregunta", "¿Esta seguro de recalcular todos los códigos?") Then
             btnBuscar.Enabled = False
             btnActualizar.Enabled = False
             btnExportar.Enabled = False
             beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+            filasRecalcular = New List(Of Object())
+            For i = 0 To gvPrincipal.RowCount - 1
+                filasRecalcular.Add(New Object() {gvPrincipal.GetRowCellValue(i, "idalmacen"), gvPrincipal.GetRowCellValue(i, "codigo_producto")})
+            Next
             BackgroundWorker1.RunWorkerAsync()
         End If
     End Sub
@@ -168,12 +173,12 @@ Public Class MovimientosConSaldoCero
             Dim fec As Date = deFechaInicio.EditValue
             ' RowCount counts only the rows left by the auto-filter row, so filtered-out products
             ' are skipped. A product on several rows is recalculated once per row.
-            For i = 0 To gvPrincipal.RowCount - 1
-                If gvPrincipal.GetRowCellValue(i, "idalmacen") = 0 Then
+            For Each fila As Object() In filasRecalcular
+                If fila(0) = 0 Then
                     Continue For
                 End If
 
-                ConsultasStock_BL.RecalculaDetalleKardex(gvPrincipal.GetRowCellValue(i, "idalmacen"), gvPrincipal.GetRowCellValue(i, "codigo_producto"), fec.Year)
+                ConsultasStock_BL.RecalculaDetalleKardex(fila(0), fila(1), fec.Year)
             Next
         Catch ex As Exception
             msg_error = ex.Message
