@@ -5,6 +5,8 @@ Public Class MovimientosNoValorizados
     Private msg_error As String
     Private BL As New TelviZo.BusinessLogic.AuditoriaInventarios_BL
     Private filtro As String
+    Private filasRecalcular As New List(Of Object())
+    Private fechaRecalcular As Object
 
     Public Sub inicio()
         ' By default the range runs from the first day of the current month to today.
@@ -22,6 +24,7 @@ Public Class MovimientosNoValorizados
         If xfrm.Tag = "1" Then
             actualizar()
         End If
+        xfrm.Dispose()
     End Sub
 
     Sub exportar()
@@ -138,28 +141,33 @@ Public Class MovimientosNoValorizados
     End Sub
     Sub recalcular()
         ' A second RunWorkerAsync on a busy worker throws, so a click during a running
-        ' recalculation is ignored.
-        If Me.BackgroundWorker1.IsBusy Then Exit Sub
+        ' recalculation or a running load is ignored.
+        If Me.BackgroundWorker1.IsBusy OrElse Me.hiloDatos.IsBusy Then Exit Sub
         If Util.confirmacion("Pregunta", "¿Esta seguro de recalcular todos los códigos?") Then
             Me.btnBuscar.Enabled = False
             Me.btnActualizar.Enabled = False
             Me.btnExportar.Enabled = False
             Me.beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+            filasRecalcular.Clear()
+            For i = 0 To Me.gvPrincipal.RowCount - 1
+                filasRecalcular.Add(New Object() {Me.gvPrincipal.GetRowCellValue(i, "idalmacen"), Me.gvPrincipal.GetRowCellValue(i, "codigo_producto")})
+            Next
+            fechaRecalcular = Me.deFechaInicio.EditValue
             BackgroundWorker1.RunWorkerAsync()
         End If
     End Sub
     Sub recalculaInicio()
         Dim dfecha As Date
         Try
-            dfecha = Me.deFechaInicio.EditValue
-            For i = 0 To Me.gvPrincipal.RowCount - 1
+            dfecha = fechaRecalcular
+            For Each fila As Object() In filasRecalcular
                 ' Rows with warehouse id 0 are skipped and are not recalculated.
-                If Me.gvPrincipal.GetRowCellValue(i, "idalmacen") = 0 Then
+                If fila(0) = 0 Then
                     Continue For
                 End If
                 ' Every row is recalculated for the year of the start date, so a product listed in
                 ' several rows is recalculated once per row.
-                TelviZo.BusinessLogic.ConsultasStock_BL.RecalculaDetalleKardex(Me.gvPrincipal.GetRowCellValue(i, "idalmacen"), Me.gvPrincipal.GetRowCellValue(i, "codigo_producto"), dfecha.Year)
+                TelviZo.BusinessLogic.ConsultasStock_BL.RecalculaDetalleKardex(fila(0), fila(1), dfecha.Year)
             Next
         Catch ex As Exception
             msg_error = ex.Message
@@ -171,6 +179,7 @@ Public Class MovimientosNoValorizados
         Me.btnActualizar.Enabled = True
         Me.btnExportar.Enabled = True
         If msg_error <> "" Then
+            Me.beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.OnlyInCustomizing
             Me.AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
             msg_error = ""
             Exit Sub
