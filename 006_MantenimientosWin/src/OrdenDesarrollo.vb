@@ -33,7 +33,7 @@ Public Class OrdenDesarrollo
 
     Private Sub btnEditar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEditar.ItemClick
         Editar()
-        GridView2.FocusedRowHandle = Id_Registro
+        GridView2.FocusedRowHandle = GridView2.LocateByValue(0, GridView2.Columns("idod"), Id_Registro)
     End Sub
 
     Private Sub GridControl1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridControl1.DoubleClick

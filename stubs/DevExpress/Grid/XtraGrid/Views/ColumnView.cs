@@ -375,6 +375,12 @@ namespace DevExpress.XtraGrid.Views.Base
         public int GetDataSourceRowIndex(int rowHandle) => IndexOf(rowHandle);
         public int GetRowHandle(int dataSourceIndex) => dataSourceIndex < 0 ? GridControl.InvalidRowHandle : handles.IndexOf(dataSourceIndex) is int h && h >= 0 ? h : GridControl.InvalidRowHandle;
         public int GetVisibleIndex(int rowHandle) => rowHandle;
+        public int LocateByValue(int startRowHandle, GridColumn column, object val)
+        {
+            for (int h = Math.Max(startRowHandle, 0); h < handles.Count; h++)
+                if (Equals(Convert.ToString(GetRowCellValue(h, column)), Convert.ToString(val))) return h;
+            return GridControl.InvalidRowHandle;
+        }
         public int GetVisibleRowHandle(int visibleIndex) => visibleIndex >= 0 && visibleIndex < handles.Count ? visibleIndex : GridControl.InvalidRowHandle;
 
         public object GetRow(int rowHandle) { int i = IndexOf(rowHandle); return i < 0 ? null : list[i]; }
