@@ -254,7 +254,7 @@ Public Class OrdenDesarrollo_Edit
 
             theImage.Save(s, System.Drawing.Imaging.ImageFormat.Jpeg)
 
-            Return s.GetBuffer()
+            Return s.ToArray()
 
         End Using
     End Function
