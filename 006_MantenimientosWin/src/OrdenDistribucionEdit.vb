@@ -112,6 +112,7 @@ Public Class OrdenDistribucionEdit
 
             If oMensaje_Confirmacion.Respuesta = True Then
                 prepara()
+                If cboVendedores.Codigo = Nothing Then Exit Sub
                 If Iddistribucion = 0 Then
                     ' The new id is stored so later saves update this order instead of inserting
                     ' another one. inicio then loads the title and the grid.
@@ -158,7 +159,7 @@ Public Class OrdenDistribucionEdit
     End Sub
 
     Private Sub btnNuevaOD_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNuevaOD.ItemClick
-        transferirDocumentos("N")
+        transferirDocumentos("S")
     End Sub
 
     Private Sub GridView1_CellValueChanging(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView1.CellValueChanging
