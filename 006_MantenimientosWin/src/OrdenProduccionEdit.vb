@@ -46,7 +46,7 @@ Public Class OrdenProduccionEdit
                 Dim rows() As DataRow = TB.Select("codigo_producto='" & dr("codigo_producto") & "'")
                 If rows.Length > 0 Then
                     For Each dt As DataRow In rows
-                        dt("produccion") = dt("cantidad") + 1
+                        dt("produccion") = dt("produccion") + dr("cantidad")
                     Next
                 Else
                     Dim fila As DataRow = TB.NewRow()
@@ -62,6 +62,7 @@ Public Class OrdenProduccionEdit
             gvDetalle.RefreshData()
             gvDetalle.BestFitColumns()
         End If
+        f.Dispose()
     End Sub
     Public Sub salir()
         Me.Close()
