@@ -92,7 +92,7 @@ Public Class Orden_Desarrollo_Reporte
     Public Sub Exportar()
         ' The temp name is unique per call, and the appended "_Fases.xls" gives the file an .xls
         ' extension, so the shell opens it with the program registered for .xls.
-        Dim Fichero As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Fases.xls"
+        Dim Fichero As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") + "_Fases.xls")
         GridView2.ExportToXls(Fichero)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(Fichero)
