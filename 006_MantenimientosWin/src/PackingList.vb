@@ -9,6 +9,8 @@ Public Class PackingList
     ''' </summary>
     Dim TB As New DataTable
     Dim msg_error As String
+    Dim fechaInicioConsulta As Object
+    Dim fechaFinConsulta As Object
     Dim BLPackingList As New TelviZo.BusinessLogic.PackingList_BL
 #Region "metodos"
 
@@ -83,6 +85,7 @@ Public Class PackingList
         Me.Close()
     End Sub
     Sub actualizar()
+        If hiloDatos.IsBusy Then Exit Sub
         ' These buttons stay disabled until actualizar_fin runs on completion. btnExportar and
         ' btnActivar are not disabled here.
         btnNuevo.Enabled = False
@@ -96,6 +99,8 @@ Public Class PackingList
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         ' ReportProgress needs WorkerReportsProgress, which the designer sets to True.
         ' RunWorkerAsync throws if the worker is still busy.
+        fechaInicioConsulta = deFechaInicio.EditValue
+        fechaFinConsulta = deFechaFin.EditValue
         hiloDatos.RunWorkerAsync()
         hiloDatos.ReportProgress(0)
 
@@ -105,7 +110,7 @@ Public Class PackingList
         Try
             ' This runs on the worker thread. The exception is stored rather than thrown so that
             ' actualizar_fin can report it on the UI thread.
-            TB = BLPackingList.traerPackingList(deFechaInicio.EditValue, deFechaFin.EditValue)
+            TB = BLPackingList.traerPackingList(fechaInicioConsulta, fechaFinConsulta)
 
         Catch ex As Exception
             msg_error = ex.Message
@@ -207,7 +212,7 @@ Public Class PackingList
             CuadroMensaje.Mensaje = "Esta seguro de Activar el Packing N° " & gvPrincipal.GetFocusedRowCellValue("idpacking")
             CuadroMensaje.ShowDialog()
             If CuadroMensaje.Respuesta = True Then
-                If BLPackingList.cambiarEstado(gvPrincipal.GetFocusedRowCellValue("idimportacion"), gvPrincipal.GetFocusedRowCellValue("idauditoria"), "01", "CAMBIO AL ESTADO ACTIVO") Then
+                If BLPackingList.cambiarEstado(gvPrincipal.GetFocusedRowCellValue("idpacking"), gvPrincipal.GetFocusedRowCellValue("idauditoria"), "01", "CAMBIO AL ESTADO ACTIVO") Then
                     Me.AlertControl1.Show(Me, "Éxito", "Se activó el Packing.", String.Empty, My.Resources.ok)
                     actualizar()
                 End If
