@@ -115,12 +115,15 @@ Public Class PackingListEdit
 
     Sub guardar()
         Try
+            If validar() Then Exit Sub
             preparar()
             If Id = 0 Then
                 BLPackingList.nuevo(BE, TBOC, TBDet, TBBultos)
+                Me.Tag = "1"
                 Me.Close()
             Else
                 BLPackingList.actualizar(BE, TBOC, TBDet, TBBultos)
+                Me.Tag = "1"
                 Me.Close()
             End If
         Catch ex As Exception
@@ -266,10 +269,12 @@ Public Class PackingListEdit
     End Sub
 
     Private Sub btnNuevo_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNuevo.ItemClick
+        Me.Tag = "0"
         guardar()
-        ' A Tag of "1" tells the caller that a save was attempted; btnSalir sets "0".
-        Me.Tag = "1"
-        Me.Close()
+        ' A Tag of "1" tells the caller that the save succeeded; btnSalir sets "0".
+        If Me.Tag = "1" Then
+            Me.Close()
+        End If
     End Sub
 
     Private Sub btnAgregarButos_Click(sender As System.Object, e As System.EventArgs) Handles btnAgregarButos.Click
@@ -286,7 +291,7 @@ Public Class PackingListEdit
 
         If busProveedor.Codigo <> Nothing Then
             'Calcular la cantidad total te cada producto en los bultos
-            Dim SumaQ = TBBultos.Compute("Sum(cantidad)", "codigo_producto = '" & gvDetalle.GetFocusedRowCellValue("codigo_producto") & "'")
+            Dim SumaQ = TBBultos.Compute("Sum(cantidad)", "idorden = " & gvOrden.GetFocusedRowCellValue("idorden") & " and codigo_producto = '" & gvDetalle.GetFocusedRowCellValue("codigo_producto") & "'")
 
             Dim frm As New PackingListBultos
             frm.NroOC = gvOrden.GetFocusedRowCellValue("numero_orden")
@@ -331,10 +336,10 @@ Public Class PackingListEdit
         FM.ShowDialog()
 
         If FM.Respuesta Then
-            ' The bulto row is found through its key values in the table rather than by grid
-            ' handle, because the grid shows a filtered view.
-            Dim Fila As DataRow = TBBultos.Select("idpacking=" & gvBultos.GetFocusedRowCellValue("idpacking") & " and idorden = " & gvBultos.GetFocusedRowCellValue("idorden") & " and codigo_producto = '" & gvBultos.GetFocusedRowCellValue("codigo_producto") & "' and secuencia=" & gvBultos.GetFocusedRowCellValue("secuencia")).FirstOrDefault
-            Fila.Delete()
+            ' The bulto row is taken from the focused grid row, which maps back to the table row
+            ' even though the grid shows a filtered view.
+            Dim Fila As DataRow = gvBultos.GetFocusedDataRow()
+            If Fila IsNot Nothing Then Fila.Delete()
             ' AcceptChanges removes the deleted row from the table outright, so it is not sent to
             ' the save as a Deleted row; the save gets only the rows that remain.
             TBBultos.AcceptChanges()
@@ -352,6 +357,7 @@ Public Class PackingListEdit
         FM.ShowDialog()
 
         If FM.Respuesta Then
+            If gvOrden.GetFocusedDataRow() Is Nothing Then Exit Sub
             ' The focused order row supplies idpacking and idorden for all three deletes. Its
             ' bultos and detail rows go first, and the order row itself goes last, so those keys
             ' stay readable until the end.
