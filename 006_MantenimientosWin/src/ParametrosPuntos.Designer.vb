@@ -515,7 +515,7 @@ Partial Class ParametrosPuntos
         '
         'txtEmailPrueba
         '
-        Me.txtEmailPrueba.EditValue = "smtp_email_prueba"
+        Me.txtEmailPrueba.EditValue = ""
         Me.txtEmailPrueba.Location = New System.Drawing.Point(459, 54)
         Me.txtEmailPrueba.MenuManager = Me.BarManager1
         Me.txtEmailPrueba.Name = "txtEmailPrueba"
