@@ -92,15 +92,15 @@ Public Class ParametrosPuntos
                                             ctrl.editvalue = p.GetValue(BE, Nothing)
                                         End If
                                     Next
-                                ElseIf controlValido(e) Then
+                                ElseIf controlValido(e) AndAlso controlVSentidad(p.Name, e.tag) Then
                                     e.editvalue = p.GetValue(BE, Nothing)
                                 End If
                             Next
-                        ElseIf controlValido(d) Then
+                        ElseIf controlValido(d) AndAlso controlVSentidad(p.Name, d.tag) Then
                             d.editvalue = p.GetValue(BE, Nothing)
                         End If
                     Next
-                ElseIf controlValido(c) Then
+                ElseIf controlValido(c) AndAlso controlVSentidad(p.Name, c.tag) Then
                     c.editvalue = p.GetValue(BE, Nothing)
                 End If
             Next
