@@ -23,6 +23,7 @@ Inherits DevExpress.XtraEditors.XtraForm
 
     Public Sub Grabar()
         Try
+            Dim idVoucherKardex As Integer = 0
             ' Moving focus out of the grid and calling UpdateCurrentRow commits any cell still
             ' being edited into TB, so the checks below see the last value typed.
             txtObs.Focus()
@@ -151,6 +152,7 @@ Inherits DevExpress.XtraEditors.XtraForm
                             ' _IdRegistro is set before the form Tag is built, so the Tag carries
                             ' the new id, e.g. "PARTE-SALIDA-152".
                             _IdRegistro = id
+                            idVoucherKardex = id
                             If _IdOrden > 0 Then
                                 AlertControl1.Show(Me, "Nuevo Parte de Entrada", "Se grabo el Parte de Entrada", "Ok", My.Resources.ok)
                                 _IdOrden = 0
@@ -217,6 +219,7 @@ Inherits DevExpress.XtraEditors.XtraForm
                         End If
                     Else
                         If Kardex_BL.Actualiza(BE, BEMovInverso, BEVou) Then
+                            idVoucherKardex = _IdRegistro
                             actualizaKardex()
                             If General.CredencialSistema = General.eCredencial.Ralvodex Then
                                 If IdOrdenDistribucion <> 0 Then
@@ -248,11 +251,12 @@ Inherits DevExpress.XtraEditors.XtraForm
                 End If
             End If
 
-            ' This call runs whenever no earlier Exit Sub was hit, even when the user declined or
-            ' the save failed. It uses whatever _IdRegistro holds at this point, and its result is
-            ' ignored.
-            If Kardex_BL.Genera_Voucher_Contable_Kardex_Movimiento(_IdRegistro) Then
+            ' This call runs only after a successful save or update, using the id of the document
+            ' that was saved. It returns False for a movement that generates no voucher.
+            If idVoucherKardex > 0 Then
+                If Kardex_BL.Genera_Voucher_Contable_Kardex_Movimiento(idVoucherKardex) Then
 
+                End If
             End If
 
         Catch ex As Exception
