@@ -233,14 +233,15 @@ Partial Public Class ParteEdit
                     Next
                     'Fin For
 
-                    Dim doc_temp As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+                    Dim doc_temp As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & "_repx")
 
                     ' The template comes from the row for the chosen series. If several rows
                     ' match, the last one written wins. A series row without a stored layout stops
                     ' printing.
                     For Each rowplantilla In TBSeries.Select("numero_Serie='" & cboSeries.EditValue & "'")
-                        If rowplantilla("archivo") = Nothing Then
+                        If IsDBNull(rowplantilla("archivo")) OrElse rowplantilla("archivo") = Nothing Then
                             AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
+                            File.Delete(doc_temp)
                             Exit Sub
                         End If
                         File.WriteAllText(doc_temp, rowplantilla("archivo"))
@@ -259,8 +260,9 @@ Partial Public Class ParteEdit
 
                             Dim plantilla As New DataTable
                             plantilla = TelviZo.BusinessLogic.Plantilla_BL.Lista_CB(5008, "S")
-                            If IsNothing(plantilla) Or plantilla.Rows.Count = 0 Then
+                            If IsNothing(plantilla) OrElse plantilla.Rows.Count = 0 Then
                                 AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
+                                File.Delete(doc_temp)
                                 Exit Sub
                             End If
                             File.WriteAllText(doc_temp, plantilla.Rows(0)("archivo"))
@@ -270,6 +272,7 @@ Partial Public Class ParteEdit
                             rpt.XrPivotGrid1.DataSource = ds
                             rpt.XrPivotGrid1.DataMember = "GUIA_REMISION"
                     End Select
+                    File.Delete(doc_temp)
 
 
                     If vista = "N" Then
@@ -523,8 +526,8 @@ Partial Public Class ParteEdit
                                     subtotal5 = subtotal5 + (le("costo_movimiento") * (IGV / 100))
                                     total5 = total5 + ((le("costo_movimiento") / txtTipoCambio.EditValue) * (IGV / 100))
                                 ElseIf cbMoneda.EditValue = "02" Then
-                                    subtotal5 = subtotal5 + ((le("costo_movimiento") * txtTipoCambio.EditValue) * (IGV / 100))
-                                    total5 = total5 + (le("costo_movimiento") * (IGV / 100))
+                                    subtotal5 = subtotal5 + (le("costo_movimiento") * (IGV / 100))
+                                    total5 = total5 + (le("costo_movimientod") * (IGV / 100))
                                 End If
                             Next
 
@@ -542,12 +545,14 @@ Partial Public Class ParteEdit
 
                             ' An "E" order zeroes the tax and keeps the totals at subtotal level.
                             ' Otherwise total = subtotal × (1 + IGV/100): 1000 with IGV 18 gives
-                            ' 1180. The tax-exempt amount is taken off in both cases below.
+                            ' 1180. The tax-exempt share is taken off only in the second case.
                             If BEOT.Local_Exterior = "E" Then
                                 dr3("importe_total_dolares") = total4
                                 dr3("importe_total_soles") = total3
                                 dr3("importe_impuesto_dolares") = 0
                                 dr3("importe_impuesto_soles") = 0
+                                total5 = 0
+                                subtotal5 = 0
 
                             Else
                                 dr3("importe_total_dolares") = total4 * ((IGV / 100) + 1)
@@ -562,7 +567,7 @@ Partial Public Class ParteEdit
 
 
                             Dim tbm As New DataTable
-                            Dim doc_temp As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+                            Dim doc_temp As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & "_repx")
                             ' Credential 111 picks its templates by code "040", and the others by
                             ' code "007". The cost report opens in the plain preview and the
                             ' quantity report in the ribbon preview.
@@ -575,13 +580,14 @@ Partial Public Class ParteEdit
                                         tbm = TelviZo.BusinessLogic.Plantilla_BL.Lista_CB(IIf(BE.Codigo_Documento = "007", ePlantilla.ParteCosto, ePlantilla.LogisticaCosto), "S")
                                 End Select
 
-                                If IsNothing(tbm) Or tbm.Rows.Count = 0 Then
+                                If IsNothing(tbm) OrElse tbm.Rows.Count = 0 Then
                                     AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
                                     Exit Sub
                                 End If
 
                                 File.WriteAllText(doc_temp, tbm.Rows(0)("archivo"))
                                 rom.LoadLayout(doc_temp)
+                                File.Delete(doc_temp)
                                 rom.SqlConnection1.ConnectionString = TelviZo.BusinessEntities.General.Conexion()
                                 rom.DataSource = okk
                                 If vista = "N" Then
@@ -599,7 +605,7 @@ Partial Public Class ParteEdit
                                         tbm = TelviZo.BusinessLogic.Plantilla_BL.Lista_CB(IIf(BE.Codigo_Documento = "007", ePlantilla.Parte, ePlantilla.Logistica), "S")
                                 End Select
 
-                                If IsNothing(tbm) Or tbm.Rows.Count = 0 Then
+                                If IsNothing(tbm) OrElse tbm.Rows.Count = 0 Then
                                     AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
                                     Exit Sub
                                 End If
@@ -607,6 +613,7 @@ Partial Public Class ParteEdit
                                 File.WriteAllText(doc_temp, tbm.Rows(0)("archivo"))
 
                                 rom.LoadLayout(doc_temp)
+                                File.Delete(doc_temp)
                                 rom.SqlConnection1.ConnectionString = TelviZo.BusinessEntities.General.Conexion()
                                 rom.DataSource = okk
                                 If vista = "N" Then
