@@ -212,6 +212,9 @@ Partial Public Class ParteEdit
             colTotalSoles.Visible = False
             colTotalDolares.Visible = False
             colPU.Visible = False
+            colCodigoDestino.Visible = False
+            requiere_costo_kardex = False
+            requiere_costo = False
             FlagCambioCodigo = False
             lblUsuarioReferencia.Visible = False
             lblUsuarioReferencia2.Visible = False
@@ -223,8 +226,8 @@ Partial Public Class ParteEdit
 
             colLote.Visible = False
 
-            ' requiere_costo_kardex and requiere_costo are set here but never reset to False, so
-            ' they stay True after switching to a movement without the flag.
+            ' requiere_costo_kardex and requiere_costo are reset to False above and set here only
+            ' when the chosen movement has the flag.
             If (IIf(IsDBNull(cbMovimiento.GetColumnValue("flag_valorizar")), "N", cbMovimiento.GetColumnValue("flag_valorizar"))) = "S" Then
                 requiere_costo_kardex = True
                 colTotalSoles.Visible = True
@@ -320,12 +323,12 @@ Partial Public Class ParteEdit
                 Select Case myValor
                     Case "01" 'SOLES
                         colTotalSoles.Visible = True
-                        ' The total column is placed last, so it takes position 5 after the unit
+                        ' The total column is placed last, so it takes position 6 after the unit
                         ' price.
-                        colTotalSoles.VisibleIndex = 5
+                        colTotalSoles.VisibleIndex = 6
                     Case "02"
                         colTotalDolares.Visible = True
-                        colTotalDolares.VisibleIndex = 5
+                        colTotalDolares.VisibleIndex = 6
                 End Select
 
             End If
