@@ -56,9 +56,9 @@ Partial Public Class ParteEdit
 
         If General.CredencialSistema = General.eCredencial.Renrotor Then
             ' Under Renrotor, the distribution is 0 when cboGeneral is empty and otherwise takes
-            ' the destination warehouse code.
+            ' the general record code.
             Me.BEMovInverso.Iddistribucion = IIf(Me.cboGeneral.Codigo = "",
-                                                0, Me.cboAlmacenDestino.Codigo)
+                                                0, Me.cboGeneral.Codigo)
         End If
 
         ' Codigo_Documento is set to "007" just above, so this branch always runs.
@@ -246,6 +246,7 @@ Partial Public Class ParteEdit
                 Else
                     ImprimirTicket(False)
                 End If
+                fMensaje.Dispose()
 
 
             Case 5008
@@ -259,6 +260,7 @@ Partial Public Class ParteEdit
 
                     Me.Imprimir("S")
                 End If
+                vConsulta.Dispose()
             Case Else
                 Me.Imprimir("S")
         End Select
@@ -275,6 +277,7 @@ Partial Public Class ParteEdit
         If vTransportista.Tag = 1 Then
             Me.busTransportista.Codigo = vTransportista.Idtransportista
         End If
+        vTransportista.Dispose()
     End Sub
 
     Private Sub cboObra_Actualizado(ByVal Valor As String) Handles cboObra.Actualizado
