@@ -24,7 +24,7 @@ Partial Public Class ParteEdit
             Dim f As New Importar_Excel
             ' With flag_cambio_codigo "S" the importer is told not to sum quantities, matching the
             ' skipped merge below.
-            If cbMovimiento.GetColumnValue("flag_cambio_codigo") = "S" Then
+            If IIf(IsDBNull(cbMovimiento.GetColumnValue("flag_cambio_codigo")), "N", cbMovimiento.GetColumnValue("flag_cambio_codigo")) = "S" Then
                 f.flag_suma_cantidades = "N"
             Else
                 f.flag_suma_cantidades = "S"
@@ -103,8 +103,10 @@ Partial Public Class ParteEdit
                             End If
                         End If
 
-                        item("costo_movimiento") = Kardex_BL.buscarCostoPorProductoMoneda(item("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) * item("cantidad")
-                        item("costo_movimientod") = Kardex_BL.buscarCostoPorProductoMoneda(item("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) / txtTipoCambio.EditValue * item("cantidad")
+                        If cbMovimiento.GetColumnValue("flag_requiere_costo") <> "S" Then
+                            item("costo_movimiento") = Kardex_BL.buscarCostoPorProductoMoneda(item("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) * item("cantidad")
+                            item("costo_movimientod") = Kardex_BL.buscarCostoPorProductoMoneda(item("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) / txtTipoCambio.EditValue * item("cantidad")
+                        End If
                     End If
                     TB.ImportRow(item)
                 Next
@@ -149,7 +151,7 @@ Partial Public Class ParteEdit
         msje.ShowDialog()
         If msje.Tag = "1" Then
             If msje.Respuesta Then
-                btnAgregarVarios.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                btnAgregarVarios.Enabled = False
                 ' Saving, new and exit stay disabled until procesoFin2 reaches the last row.
                 btnNuevo.Enabled = False
                 btnGrabar.Enabled = False
