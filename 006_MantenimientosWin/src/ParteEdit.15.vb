@@ -15,7 +15,8 @@ Partial Public Class ParteEdit
     Public Sub ImprimirTicket(ByVal Imprimir As Boolean)
         Dim intanchoMaximo As Integer
         Dim rutaCompletaArchivo As String
-        Dim Cantidad_Total As Integer
+        Dim Cantidad_Total As Decimal
+        Dim streamWriter As System.IO.StreamWriter = Nothing
         Try
             intanchoMaximo = 40
             Randomize()
@@ -23,7 +24,7 @@ Partial Public Class ParteEdit
             ' something like "0.7055475.txt". The setting must end with a path separator because
             ' nothing is inserted between the folder and the name.
             rutaCompletaArchivo = ConfigurationManager.AppSettings("ruta_impresion_pos") & CStr(Rnd()) & ".txt"
-            Dim streamWriter As System.IO.StreamWriter = System.IO.File.CreateText(rutaCompletaArchivo)
+            streamWriter = System.IO.File.CreateText(rutaCompletaArchivo)
 
             streamWriter.WriteLine(Definiciones.Centrar_Impresion(System.Configuration.ConfigurationManager.AppSettings("nombre_tienda_pos"), intanchoMaximo))
             streamWriter.WriteLine("")
@@ -68,8 +69,8 @@ Partial Public Class ParteEdit
                     ' PadLeft only pads and never cuts, so with the "n" format a quantity such as
                     ' 1,234.00 takes eight characters and the line runs past 40 columns.
                     streamWriter.WriteLine(fila("producto").Substring(0, 33).ToString.PadRight(33) & "  " & Format(fila("cantidad"), "n").PadLeft(5))
-                    ' Cantidad_Total is an Integer, so each running sum of fractional quantities
-                    ' is rounded to whole units before the total is printed.
+                    ' Cantidad_Total is a Decimal, so fractional quantities are kept in the
+                    ' printed total.
                     Cantidad_Total = Cantidad_Total + fila("cantidad")
                 Else
                     streamWriter.WriteLine(fila("producto").ToString.PadRight(33) & "  " & Format(fila("cantidad"), "n").PadLeft(5))
@@ -116,6 +117,7 @@ Partial Public Class ParteEdit
             End If
 
         Catch ex As Exception
+            If streamWriter IsNot Nothing Then streamWriter.Close()
             AlertControl1.Show(Me, "Error", ex.Message)
         End Try
 
