@@ -289,9 +289,9 @@ Partial Public Class ParteEdit
     End Sub
 
     ''' <summary>
-    ''' The editor opens only when Editar is True and the row's idorden is not above zero. The
-    ''' consignment branch only shows an alert here; the consignment block on quantity lives in
-    ''' CellValueChanged.
+    ''' The editor opens only when Editar is True, the row's idorden is not above zero and the
+    ''' document is not a consignment. The consignment branch shows an alert and cancels the
+    ''' editor; the consignment block on quantity also lives in CellValueChanged.
     ''' </summary>
     Private Sub GridView2_ShowingEditor(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles GridView1.ShowingEditor
         If Editar = False Then
@@ -304,6 +304,7 @@ Partial Public Class ParteEdit
 
         If BE.Flag_consignacion = "S" Then
             AlertControl1.Show(Me, "Denegado", "No puede modificar un item que salio desde una Consignación.", "", My.Resources.problema)
+            e.Cancel = True
             Exit Sub
         Else
 
