@@ -117,12 +117,12 @@ Partial Public Class ParteEdit
     Sub traerFrentes()
         Try
             ' Frentes depend on the selected warehouse, so this must run after cbAlmacen has a
-            ' value. Any exception is ignored, leaving TBFrentes and cbFrentes as they were.
+            ' value. On an exception an alert is shown, leaving TBFrentes and cbFrentes as they were.
             TBFrentes = Almacen_BL.almacenesFrentes(cbAlmacen.EditValue)
             cbFrentes.DataSource = TBFrentes
 
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
 
     End Sub
