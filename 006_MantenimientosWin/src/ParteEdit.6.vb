@@ -79,7 +79,7 @@ Partial Public Class ParteEdit
             For Each dr As DataRow In ProductosInventarios.Filas
                 ' An empty or null conversion code matches on product code alone. Otherwise both
                 ' codes must match, so one product can appear once per conversion code.
-                If IsDBNull(dr("codigo_producto_conversion")) Or dr("codigo_producto_conversion") = Nothing Then
+                If IsDBNull(dr("codigo_producto_conversion")) OrElse dr("codigo_producto_conversion") = Nothing Then
                     drs = TB.Select("codigo_producto='" & dr("codigo_producto") & "'")
                 Else
                     drs = TB.Select("codigo_producto='" & dr("codigo_producto") & "' and codigo_producto_conversion='" & dr("codigo_producto_conversion") & "'")
@@ -142,7 +142,7 @@ Partial Public Class ParteEdit
 
                         ' Example with costo 10, cantidad 3 and exchange rate 4. Currency "01"
                         ' gives costo_movimiento 30, costo_movimientod 7.5 and precio_unitario 10.
-                        ' Currency "02" gives 120, 7.5 and 2.5. Any other currency code leaves
+                        ' Currency "02" gives 30, 7.5 and 2.5. Any other currency code leaves
                         ' these fields unset.
                         Select Case Me.cbMoneda.EditValue
                             Case "01"
@@ -150,7 +150,7 @@ Partial Public Class ParteEdit
                                 newrow("costo_movimientod") = (costo * newrow("cantidad")) / Me.txtTipoCambio.EditValue
                                 newrow("precio_unitario") = costo
                             Case "02"
-                                newrow("costo_movimiento") = costo * newrow("cantidad") * Me.txtTipoCambio.EditValue
+                                newrow("costo_movimiento") = costo * newrow("cantidad")
                                 newrow("costo_movimientod") = (costo * newrow("cantidad")) / Me.txtTipoCambio.EditValue
                                 newrow("precio_unitario") = costo / Me.txtTipoCambio.EditValue
                         End Select
@@ -160,6 +160,8 @@ Partial Public Class ParteEdit
                         newrow("precio_unitario") = 0.0
                     End If
 
+                    ' Every line is then valued at the warehouse's average cost, as Mov. Internos
+                    ' values its lines, so an exit or transfer carries its cost.
                     costo = Kardex_BL.buscarCostoPorProductoMoneda(newrow("codigo_producto"), Me.cbAlmacen.EditValue, Me.cbMoneda.EditValue)
 
                     Select Case Me.cbMoneda.EditValue
@@ -168,7 +170,7 @@ Partial Public Class ParteEdit
                             newrow("costo_movimientod") = (costo * newrow("cantidad")) / Me.txtTipoCambio.EditValue
                             newrow("precio_unitario") = costo
                         Case "02"
-                            newrow("costo_movimiento") = costo * newrow("cantidad") * Me.txtTipoCambio.EditValue
+                            newrow("costo_movimiento") = costo * newrow("cantidad")
                             newrow("costo_movimientod") = (costo * newrow("cantidad")) / Me.txtTipoCambio.EditValue
                             newrow("precio_unitario") = costo / Me.txtTipoCambio.EditValue
                     End Select
@@ -243,7 +245,7 @@ Partial Public Class ParteEdit
                                     Dim drE As DataRow() = TB.Select("codigo_producto='" & IIf(i = 1, dr("codigo_botella"), dr("codigo_caja")) & "'")
                                     If drE.Length = 0 Then
                                         newrow = TB.NewRow
-                                        newrow("secuencia") = TB.Rows.Count + 1 + i
+                                        newrow("secuencia") = TB.Rows.Count + 1
                                         Dim bl As New Producto_BE
                                         If i = 1 Then
                                             bl = Producto_BL.buscarCodigoEnvase(dr("codigo_producto"), "B")
