@@ -32,11 +32,11 @@ Partial Public Class ParteEdit
                         If r("costo_movimiento") = 0 Then
                             r("precio_unitario") = 0
                         Else
-                            ' A price is set only when more than one whole package results, which
+                            ' A price is set only when at least one whole package results, which
                             ' also avoids dividing by zero. With cost 100 and 2.5 packages, Fix
                             ' gives 2 and the price is 50; with exactly one package the price is
-                            ' 0.
-                            If Fix(cantidad) > 1 Then
+                            ' the cost.
+                            If Fix(cantidad) >= 1 Then
                                 r("precio_unitario") = (r("costo_movimiento") / Fix(cantidad))
                             Else
                                 r("precio_unitario") = 0
@@ -54,7 +54,7 @@ Partial Public Class ParteEdit
     Public Sub Grabar_Parte()
         BE.IdKardex = _IdRegistro
         BE.IdAlmacen = CInt(cbAlmacen.EditValue)
-        BE.Numero_Documento = CInt(IIf(txtNumero_documento.OldEditValue = Nothing, 0, txtNumero_documento.EditValue))
+        BE.Numero_Documento = CInt(IIf(txtNumero_documento.EditValue = Nothing, 0, txtNumero_documento.EditValue))
         BE.Numero_Serie = CInt(IIf(cboSeries.EditValue = Nothing, 0, cboSeries.EditValue))
 
         BE.IdAuditoria = IdAuditoria
