@@ -109,7 +109,7 @@ Partial Public Class ParteEdit
             ' The amount is the warehouse unit cost times the quantity; for example, 2.50 × 4 =
             ' 10.00 soles, and at an exchange rate of 3.75 that is 10.00 / 3.75 ≈ 2.67 dollars.
             mntTotal = dtcosto * drs("cantidad")
-            DocBE1.Importe_Soles = mntTotal
+            DocBE1.Importe_Soles = Math.Round(mntTotal, 2, MidpointRounding.AwayFromZero)
             DocBE1.Importe_Dolares = mntTotal / txtTipoCambio.EditValue
             listDet.Add(DocBE1)
 
@@ -145,8 +145,8 @@ Partial Public Class ParteEdit
             DocBE2.Codigo_Moneda = BEVou.Codigo_Moneda
             DocBE2.Moneda = BEVou.Moneda
 
-            ' Only the credit amount in soles is rounded to 2 decimals, half away from zero; for
-            ' example, 10.125 becomes 10.13, while the debit keeps 10.125.
+            ' The debit and credit amounts in soles are both rounded to 2 decimals, half away from
+            ' zero; for example, 10.125 becomes 10.13 on both lines.
             DocBE2.Importe_Soles = Math.Round(mntTotal, 2, MidpointRounding.AwayFromZero)
             DocBE2.Importe_Dolares = mntTotal / txtTipoCambio.EditValue
             listDet.Add(DocBE2)
