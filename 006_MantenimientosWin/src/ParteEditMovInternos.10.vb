@@ -74,6 +74,7 @@ Partial Public Class ParteEditMovInternos
             End If
 
             Dim msg As New Mensaje_Confirmacion
+            Dim grabado As Boolean = False
             If _Codigo_Documento = "007" Then
                 msg.Titulo = "Parte de Entrada"
                 msg.Mensaje = "¿Desea Grabar el Parte de Entrada?"
@@ -125,6 +126,7 @@ Partial Public Class ParteEditMovInternos
                         ' A result above 0 is the new document id; 0 or less means nothing was
                         ' saved.
                         If IdResultado > 0 Then
+                            grabado = True
 
                             actualizaKardex()
 
@@ -246,6 +248,7 @@ Partial Public Class ParteEditMovInternos
                         End If
                     Else
                         If Kardex_BL.Actualiza(BE, BEMovInverso, BEVou) Then
+                            grabado = True
 
                             actualizaKardex()
 
@@ -287,10 +290,11 @@ Partial Public Class ParteEditMovInternos
 
 
 
-            ' This runs after the confirmation whatever the answer, including a declined or failed
-            ' save; only the earlier Exit Sub checks skip it. After a new save _IdRegistro already
-            ' holds the id returned by Nuevo.
-            Dim clb = Kardex_BL.Genera_Voucher_Contable_Kardex_Movimiento(_IdRegistro)
+            ' This runs only after a confirmed save or update that succeeded. After a new save
+            ' _IdRegistro already holds the id returned by Nuevo.
+            If grabado Then
+                Dim clb = Kardex_BL.Genera_Voucher_Contable_Kardex_Movimiento(_IdRegistro)
+            End If
 
         Catch ex As Exception
             ' Any exception ends Grabar with this alert and the form stays open. Steps that

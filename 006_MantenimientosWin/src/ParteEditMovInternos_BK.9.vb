@@ -77,6 +77,7 @@ Partial Public Class ParteEditMovInternos_BK
             End If
 
             Dim msg As New Mensaje_Confirmacion
+            Dim grabado As Boolean = False
             If _Codigo_Documento = "007" Then msg.Titulo = "Parte de Entrada" : msg.Mensaje = "¿Desea Grabar el Parte de Entrada?"
             If _Codigo_Documento = "008" Then msg.Titulo = "Parte de Salida" : msg.Mensaje = "¿Desea Grabar el Parte de Salida?"
             If _Codigo_Documento = "005" Then msg.Titulo = "Guía de Remisión" : msg.Mensaje = "¿Desea Grabar la Guía de Remisión?"
@@ -111,6 +112,7 @@ Partial Public Class ParteEditMovInternos_BK
                         ' A positive return is the new slip's id and is kept in _IdRegistro. Zero
                         ' or less means nothing was saved.
                         If i > 0 Then
+                            grabado = True
                             actualizaKardex()
                             ' Queued balance rows are sent only for warehouse 196, only when
                             ' ListaDetMQ_Valor is set and only when the list has rows. The list is
@@ -199,6 +201,7 @@ Partial Public Class ParteEditMovInternos_BK
                         ' The update path receives no RabbitMQ sender and no requirement, and
                         ' sends no queued balance rows.
                         If Kardex_BL.Actualiza(BE, BEMovInverso, BEVou) Then
+                            grabado = True
                             actualizaKardex()
                             If _Codigo_Documento = "007" Then
                                 AlertControl1.Show(Me, "Parte de Entrada Actualizada", "Se actualizo el Parte de Entrada.", "", My.Resources.ok)
@@ -224,7 +227,10 @@ Partial Public Class ParteEditMovInternos_BK
                     End If
                 End If
             End If
-            Dim gg = Kardex_BL.Genera_Voucher_Contable_Kardex_Movimiento(_IdRegistro)
+            ' Only after a confirmed save or update that succeeded.
+            If grabado Then
+                Dim gg = Kardex_BL.Genera_Voucher_Contable_Kardex_Movimiento(_IdRegistro)
+            End If
 
         Catch ex As Exception
             ' Any exception in the save shows the support alert, with the exception text as
