@@ -242,7 +242,7 @@ Partial Public Class ParteEditMovInternos
                                             ' gives 2 boxes and 6 bottles. Boxes add up across
                                             ' presentations, while bottles keep only the last
                                             ' remainder.
-                                            intContB += dr.Item("cantidad") / fila("factor_alm_multiplica_por")
+                                            intContB += Fix(dr.Item("cantidad") / fila("factor_alm_multiplica_por"))
                                             intContK = dr.Item("cantidad") Mod fila("factor_alm_multiplica_por")
 
                                         End If
@@ -321,7 +321,8 @@ Partial Public Class ParteEditMovInternos
 
                     '#Region "Plantillas en Listado"
 
-                    Dim pt As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+                    Dim ptTmp As String = My.Computer.FileSystem.GetTempFileName
+                    Dim pt As String = ptTmp & "_repx"
 
                     ' Each series row matching the selected series writes its template over the
                     ' same temp file, so the last match is the one loaded. A matching row with no
@@ -330,6 +331,7 @@ Partial Public Class ParteEditMovInternos
 
                         If x.Item("archivo") = Nothing Then
                             AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
+                            BorrarTemporales(ptTmp, pt)
                             Exit Sub
                         End If
 
@@ -357,8 +359,9 @@ Partial Public Class ParteEditMovInternos
 
                             tbl = Plantilla_BL.Lista_CB(eGuiaTraslados.ListadoGuiaRemision, "S")
 
-                            If IsNothing(tbl) Or tbl.Rows.Count = 0 Then
+                            If IsNothing(tbl) OrElse tbl.Rows.Count = 0 Then
                                 AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
+                                BorrarTemporales(ptTmp, pt)
                                 Exit Sub
                             Else
                                 System.IO.File.WriteAllText(pt, tbl.Rows(0)("archivo"))
@@ -383,6 +386,8 @@ Partial Public Class ParteEditMovInternos
                         RPT.Print()
 
                     End If
+
+                    BorrarTemporales(ptTmp, pt)
 
 
                     '#End Region
@@ -500,7 +505,7 @@ Partial Public Class ParteEditMovInternos
 
                                                 If fila("flag_predeterminado") <> "S" Then
 
-                                                    intContB += r("cantidad") / fila("factor_alm_multiplica_por")
+                                                    intContB += Fix(r("cantidad") / fila("factor_alm_multiplica_por"))
                                                     intContK = r("cantidad") Mod fila("factor_alm_multiplica_por")
 
                                                 End If
@@ -683,8 +688,8 @@ Partial Public Class ParteEditMovInternos
                                 ElseIf cbMoneda.EditValue = "02" Then
 
 
-                                    igv_soles += rf("costo_movimiento") * txtTipoCambio.EditValue * (IGV / 100)
-                                    igv_dolares += rf("costo_movimiento") * (IGV / 100)
+                                    igv_soles += rf("costo_movimiento") * (IGV / 100)
+                                    igv_dolares += rf("costo_movimientod") * (IGV / 100)
 
                                 End If
                             Next
@@ -716,10 +721,12 @@ Partial Public Class ParteEditMovInternos
                             End If
 
 
-                            ' The flagged rows' tax share also comes off the total. For the
-                            ' example above, 1000 * 1.18 = 1180, minus 36, gives 1144.
-                            dr("importe_total_dolares") = dr("importe_total_dolares") - igv_dolares
-                            dr("importe_total_soles") = dr("importe_total_soles") - igv_soles
+                            ' The flagged rows' tax share also comes off the total of a local
+                            ' order. For the example above, 1000 * 1.18 = 1180, minus 36, gives 1144.
+                            If OC.Local_Exterior <> "E" Then
+                                dr("importe_total_dolares") = dr("importe_total_dolares") - igv_dolares
+                                dr("importe_total_soles") = dr("importe_total_soles") - igv_soles
+                            End If
 
                             dr("firma") = buscarFirma()
 
@@ -727,7 +734,8 @@ Partial Public Class ParteEditMovInternos
                             ds.Tables(0).AcceptChanges()
 
                             Dim plant As New DataTable
-                            Dim pt As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+                            Dim ptTmp As String = My.Computer.FileSystem.GetTempFileName
+                            Dim pt As String = ptTmp & "_repx"
 
                             If fi.Costos = True Then
 
@@ -743,8 +751,9 @@ Partial Public Class ParteEditMovInternos
 
                                 ' With no active template for the chosen kind, printing stops and
                                 ' the user is told to create one.
-                                If IsNothing(plant) Or plant.Rows.Count = 0 Then
+                                If IsNothing(plant) OrElse plant.Rows.Count = 0 Then
                                     AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
+                                    BorrarTemporales(ptTmp, pt)
                                     Exit Sub
                                 Else
                                     System.IO.File.WriteAllText(pt, plant.Rows(0)("archivo"))
@@ -776,8 +785,9 @@ Partial Public Class ParteEditMovInternos
                                     plant = Plantilla_BL.Lista_CB(IIf(BE.Codigo_Documento = "007", TelviZo.BusinessEntities.General.ePlantilla.ParteConDetalleSinCosto, TelviZo.BusinessEntities.General.ePlantilla.ParteSinDetalleSinCosto), "S")
                                 End If
 
-                                If IsNothing(plant) Or plant.Rows.Count = 0 Then
+                                If IsNothing(plant) OrElse plant.Rows.Count = 0 Then
                                     AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
+                                    BorrarTemporales(ptTmp, pt)
                                     Exit Sub
                                 Else
                                     System.IO.File.WriteAllText(pt, plant.Rows(0)("archivo"))
@@ -801,6 +811,8 @@ Partial Public Class ParteEditMovInternos
 
                             End If
 
+                            BorrarTemporales(ptTmp, pt)
+
                         End If
 
                     End If
@@ -813,6 +825,12 @@ Partial Public Class ParteEditMovInternos
             ' the exception text as detail, and nothing is printed.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
+    End Sub
+
+    Private Sub BorrarTemporales(ParamArray rutas() As String)
+        For Each ruta As String In rutas
+            System.IO.File.Delete(ruta)
+        Next
     End Sub
 
 #End Region
