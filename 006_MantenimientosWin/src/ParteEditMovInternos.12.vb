@@ -180,6 +180,9 @@ Partial Public Class ParteEditMovInternos
             cboEstablecimientos.Visible = False
             TipoMovimientoInverso = 0
             colLote.Visible = False
+            requiere_costo_kardex = False
+            requiere_costo = False
+            colCodigoDestino.Visible = False
 
             'VALORIZA
             If IIf(IsDBNull(cbMovimiento.GetColumnValue("flag_valorizar")), "N", cbMovimiento.GetColumnValue("flag_valorizar")) = "S" Then
@@ -256,18 +259,17 @@ Partial Public Class ParteEditMovInternos
             If IIf(IsDBNull(cbMovimiento.GetColumnValue("flag_requiere_costo")), "N", cbMovimiento.GetColumnValue("flag_requiere_costo")) = "S" Then
                 requiere_costo = True
                 colPU.Visible = True
-                ' The price and total columns are both set to index 5, so the later assignment
-                ' decides which column takes that slot.
+                ' The total column is set to index 6, after the unit price.
                 colPU.VisibleIndex = 5
                 ' Currency codes other than "01" and "02" show only the unit price, with no total
                 ' column.
                 Select Case cbMoneda.EditValue
                     Case "01"
                         colTotalSoles.Visible = True
-                        colTotalSoles.VisibleIndex = 5
+                        colTotalSoles.VisibleIndex = 6
                     Case "02"
                         colTotalDolares.Visible = True
-                        colTotalDolares.VisibleIndex = 5
+                        colTotalDolares.VisibleIndex = 6
                 End Select
             End If
             If IIf(IsDBNull(cbMovimiento.GetColumnValue("flag_cambio_codigo")), "N", cbMovimiento.GetColumnValue("flag_cambio_codigo")) = "S" Then
