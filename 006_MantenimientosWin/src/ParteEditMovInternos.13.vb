@@ -62,10 +62,9 @@ Partial Public Class ParteEditMovInternos
         BEMovInverso.Fecha_traslado = BE.Fecha_traslado
         BEMovInverso.idalmacen_origen = CInt(cbAlmacen.EditValue)
         If (General.CredencialSistema = General.eCredencial.TelviZo) Then
-            ' The distribution is 0 when no general record is chosen, and the destination
-            ' warehouse otherwise. IIf evaluates both branches, so the destination value is read
-            ' either way.
-            BEMovInverso.Iddistribucion = IIf(cboGeneral.Codigo = "", 0, cboAlmacenDestino.EditValue)
+            ' The distribution is 0 when no general record is chosen, and the chosen general
+            ' record (cboGeneral) otherwise.
+            BEMovInverso.Iddistribucion = IIf(cboGeneral.Codigo = "", 0, cboGeneral.Codigo)
         End If
         If BEMovInverso.Codigo_Documento = "007" Then
             BEMovInverso.Codigo_Documento_Factura = busDocumentoFactura.Codigo
@@ -225,6 +224,7 @@ Partial Public Class ParteEditMovInternos
                 Else
                     ImprimirTicket(False)
                 End If
+                mensaje.Dispose()
             Case Else
                 Imprimir("S")
         End Select
@@ -245,6 +245,7 @@ Partial Public Class ParteEditMovInternos
         If frm.Tag = 1 Then
             busTransportista.Codigo = frm.Idtransportista
         End If
+        frm.Dispose()
 
     End Sub
 
