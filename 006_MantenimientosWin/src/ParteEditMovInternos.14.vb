@@ -31,7 +31,7 @@ Partial Public Class ParteEditMovInternos
 
             ' With flag_cambio_codigo = "S" the importer is told not to sum quantities. Any other
             ' value, including null, makes it sum them.
-            If cbMovimiento.GetColumnValue("flag_cambio_codigo") = "S" Then
+            If IIf(IsDBNull(cbMovimiento.GetColumnValue("flag_cambio_codigo")), "N", cbMovimiento.GetColumnValue("flag_cambio_codigo")) = "S" Then
                 Importar_Excel.flag_suma_cantidades = "N"
             Else
                 Importar_Excel.flag_suma_cantidades = "S"
@@ -110,9 +110,10 @@ Partial Public Class ParteEditMovInternos
 
                             End If
 
+                        Else
+                            row("costo_movimiento") = BusinessLogic.Kardex_BL.buscarCostoPorProductoMoneda(row("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) * row("cantidad")
+                            row("costo_movimientod") = (BusinessLogic.Kardex_BL.buscarCostoPorProductoMoneda(row("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) / txtTipoCambio.EditValue) * row("cantidad")
                         End If
-                        row("costo_movimiento") = BusinessLogic.Kardex_BL.buscarCostoPorProductoMoneda(row("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) * row("cantidad")
-                        row("costo_movimientod") = (BusinessLogic.Kardex_BL.buscarCostoPorProductoMoneda(row("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) / txtTipoCambio.EditValue) * row("cantidad")
 
                     End If
 
@@ -161,7 +162,8 @@ Partial Public Class ParteEditMovInternos
 
         If Mensaje_Confirmacion.Tag = "1" Then
             If Mensaje_Confirmacion.Respuesta = True Then
-                btnAgregarVarios.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                btnAgregarVarios.Enabled = False
+                btnImportar.Enabled = False
                 ' These stay disabled until procesoFin2 has handled the last row, so the document
                 ' cannot be saved, reset or closed mid-recalculation.
                 btnNuevo.Enabled = False
@@ -221,6 +223,7 @@ Partial Public Class ParteEditMovInternos
         If Posicion >= TB.Rows.Count Then
             AlertControl1.Show(Me, "Exito", "El proceso de Reclaculo de Kardex se realizo con exito", "", My.Resources.ok)
             btnAgregarVarios.Enabled = True
+            btnImportar.Enabled = True
             btnNuevo.Enabled = True
             btnGrabar.Enabled = True
             btnSalir.Enabled = True
