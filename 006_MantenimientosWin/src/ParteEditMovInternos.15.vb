@@ -16,13 +16,13 @@ Partial Public Class ParteEditMovInternos
     Public Sub ImprimirTicket(Imprimir As Boolean)
         Try
             Dim Caracteres As Integer = 40
-            Dim Cantidad_Total As Integer
+            Dim Cantidad_Total As Decimal
             Dim line As DataRow
             Randomize()
             ' Rnd gives a fraction below 1, appended as is, so the setting must end with a path
             ' separator.
             Dim fichero As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim sw As StreamWriter = File.CreateText(fichero)
+            Using sw As StreamWriter = File.CreateText(fichero)
             'Cabecera del Ticket
             sw.WriteLine(Centrar_Impresion(ConfigurationManager.AppSettings("nombre_tienda_pos"), Caracteres))
             sw.WriteLine("")
@@ -82,6 +82,7 @@ Partial Public Class ParteEditMovInternos
             sw.WriteLine(("Usuario: " + ConfigurationManager.AppSettings("usuario_id")).PadRight(22) + (BE.Fecha.Date & " " & Format(Now, "H:mm")).PadLeft(16))
             sw.WriteLine("")
             sw.Close()
+            End Using
             ' Equals throws when this setting is missing, and the catch turns that into an alert.
             ' With "1" the file always goes to the thermal printer, whatever Imprimir says.
             ' Otherwise it prints only when Imprimir is True.
