@@ -305,10 +305,10 @@ Partial Public Class ParteEditMovInternos
             e.Cancel = True
         End If
 
-        ' For consignments only the alert is shown here. e.Cancel keeps whatever the checks above
-        ' set.
+        ' For consignments the alert is shown and the editor is cancelled.
         If BE.Flag_consignacion = "S" Then
             AlertControl1.Show(Me, "Denegado", "No puede modificar un item que salio desde una Consignación.", "", My.Resources.problema)
+            e.Cancel = True
             Exit Sub
         Else
 
