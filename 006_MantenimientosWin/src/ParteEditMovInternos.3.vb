@@ -81,6 +81,7 @@ Partial Public Class ParteEditMovInternos
                     AlertControl1.Show(Me, "Eliminando", "Se elimino el Producto: " & nom_producto, "ok", My.Resources.ok)
                 End If
             End If
+            frm.Dispose()
         Else
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro para eliminar", "error", My.Resources.problema)
         End If
@@ -96,13 +97,13 @@ Partial Public Class ParteEditMovInternos
         Dim strName As String = ""
 
         If _Codigo_Documento = "007" Then
-            ' The suffix is appended to a temporary file that already exists, so the export writes
-            ' to a new path beside it.
-            strName = My.Computer.FileSystem.GetTempFileName().ToString() + "Parte de Entrada.xls"
+            ' The suffix is appended to a random name in the temporary folder, so the export writes
+            ' to a new path there.
+            strName = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "Parte de Entrada.xls"
         ElseIf _Codigo_Documento = "008" Then
-            strName = My.Computer.FileSystem.GetTempFileName().ToString() + "Parte de Salida.xls"
+            strName = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "Parte de Salida.xls"
         ElseIf _Codigo_Documento = "005" Then
-            strName = My.Computer.FileSystem.GetTempFileName().ToString() + "Guia de Remision.xls"
+            strName = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "Guia de Remision.xls"
         End If
 
         GridView1.ExportToXls(strName)
