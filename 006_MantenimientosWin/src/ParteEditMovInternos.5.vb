@@ -60,11 +60,12 @@ Partial Public Class ParteEditMovInternos
     End Sub
 
     Public Sub traerFrentes()
-        ' Any load failure is swallowed, leaving the previous fronts list in the lookup.
+        ' A load failure is reported to the user and leaves the previous fronts list in the lookup.
         Try
             TBFrentes = Almacen_BL.almacenesFrentes(Me.cbAlmacen.EditValue)
             cbFrentes.DataSource = TBFrentes
         Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 #End Region
