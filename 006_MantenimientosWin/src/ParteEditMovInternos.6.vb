@@ -74,7 +74,7 @@ Partial Public Class ParteEditMovInternos
 
                 ' A line matches on product code alone when the picked row has no conversion code,
                 ' and on both codes otherwise.
-                If IsDBNull(Prod.Item("codigo_producto_conversion")) Or Prod.Item("codigo_producto_conversion") = Nothing Then
+                If IsDBNull(Prod.Item("codigo_producto_conversion")) OrElse Prod.Item("codigo_producto_conversion") = Nothing Then
                     ExisteRegistro = TB.Select("codigo_producto='" & Prod.Item("codigo_producto") & "'")
                 Else
                     ExisteRegistro = TB.Select("codigo_producto='" & Prod.Item("codigo_producto") & "' and codigo_producto_conversion='" & Prod.Item("codigo_producto_conversion") & "'")
@@ -146,7 +146,7 @@ Partial Public Class ParteEditMovInternos
                                 drProducto("costo_movimientod") = (costo_unitario * drProducto("cantidad")) / txtTipoCambio.EditValue
                                 drProducto("precio_unitario") = costo_unitario
                             Case "02"
-                                drProducto("costo_movimiento") = ((costo_unitario * drProducto("cantidad")) * txtTipoCambio.EditValue)
+                                drProducto("costo_movimiento") = (costo_unitario * drProducto("cantidad"))
                                 drProducto("costo_movimientod") = (costo_unitario * drProducto("cantidad")) / txtTipoCambio.EditValue
                                 drProducto("precio_unitario") = costo_unitario / txtTipoCambio.EditValue
                         End Select
@@ -161,7 +161,7 @@ Partial Public Class ParteEditMovInternos
 
                     ' For "01" the cost is in the local currency. Example: cost 10, quantity 3 and
                     ' rate 4 give costo_movimiento 30, costo_movimientod 7.5 and precio_unitario
-                    ' 10. For "02" the same numbers give 120, 7.5 and 2.5. Both cases need a
+                    ' 10. For "02" the same numbers give 30, 7.5 and 2.5. Both cases need a
                     ' nonzero exchange rate. Any other currency leaves these fields as set above.
                     Select Case cbMoneda.EditValue
                         Case "01"
@@ -169,7 +169,7 @@ Partial Public Class ParteEditMovInternos
                             drProducto("costo_movimientod") = ((costo_unitario * drProducto("cantidad")) / txtTipoCambio.EditValue)
                             drProducto("precio_unitario") = costo_unitario
                         Case "02"
-                            drProducto("costo_movimiento") = ((costo_unitario * drProducto("cantidad")) * txtTipoCambio.EditValue)
+                            drProducto("costo_movimiento") = (costo_unitario * drProducto("cantidad"))
                             drProducto("costo_movimientod") = (costo_unitario * drProducto("cantidad")) / txtTipoCambio.EditValue
                             drProducto("precio_unitario") = costo_unitario / txtTipoCambio.EditValue
                     End Select
@@ -249,7 +249,7 @@ Partial Public Class ParteEditMovInternos
 
                                     If ExisteRegistroE.Length = 0 Then
                                         drProducto = TB.NewRow()
-                                        drProducto("secuencia") = TB.Rows.Count + 1 + i
+                                        drProducto("secuencia") = TB.Rows.Count + 1
 
                                         Dim beEnvase As New Producto_BE
                                         If i = 1 Then
