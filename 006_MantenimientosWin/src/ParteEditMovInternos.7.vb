@@ -48,8 +48,8 @@ Partial Public Class ParteEditMovInternos
                             Else
                                 ' Fix drops the fraction of a package. With a cost of 100 and 2
                                 ' packages the price is 50. With 18 units and a factor of 12, 1.5
-                                ' packages truncates to 1, so the price becomes 0.
-                                If Fix(total_cantidad) > 1 Then
+                                ' packages truncates to 1, so the price equals the cost.
+                                If Fix(total_cantidad) >= 1 Then
                                     IT!precio_unitario = IT!costo_movimiento / Fix(total_cantidad)
                                 Else
                                     IT!precio_unitario = 0
@@ -70,7 +70,7 @@ Partial Public Class ParteEditMovInternos
     Sub Grabar_Parte()
         BE.IdKardex = _IdRegistro
         BE.IdAlmacen = CInt(cbAlmacen.EditValue)
-        BE.Numero_Documento = CInt(IIf(txtNumero_documento.OldEditValue = Nothing, 0, txtNumero_documento.EditValue))
+        BE.Numero_Documento = CInt(IIf(txtNumero_documento.EditValue = Nothing, 0, txtNumero_documento.EditValue))
         BE.Numero_Serie = CInt(IIf(cboSeries.EditValue = Nothing, 0, cboSeries.EditValue))
         BE.IdAuditoria = IdAuditoria
         BE.Codigo_Documento = _Codigo_Documento
