@@ -125,7 +125,7 @@ Partial Public Class ParteEditMovInternos
                 ' warehouse. Type 2 has no check.
                 Case 1 : If Val(cboAlmacenDestino.EditValue) = 0 Then
                         AlertControl1.Show(Me, "Denegado", "Debe elegir el almacén de destino.", "", My.Resources.problema)
-                        cboGeneral.Focus()
+                        cboAlmacenDestino.Focus()
                         resultado = True
                     End If
                 Case 2
@@ -150,7 +150,7 @@ Partial Public Class ParteEditMovInternos
         If cboAlmacenDestino.Visible = True Then
             If cboAlmacenDestino.EditValue = Nothing Then
                 AlertControl1.Show(Me, "Denegado", "Debe seleccionar un Almacén de Destino.", "", My.Resources.problema)
-                cboUsuarioReferencia.Focus()
+                cboAlmacenDestino.Focus()
                 resultado = True
             End If
         End If
