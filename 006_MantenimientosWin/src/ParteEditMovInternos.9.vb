@@ -121,7 +121,7 @@ Partial Public Class ParteEditMovInternos
             ' Average cost is looked up per product and warehouse, so each row costs one lookup.
             Dim costo_promedio As Decimal = Kardex_BL.buscarCostoPorProducto(item("codigo_producto"), cbAlmacen.EditValue)
             ''se calcula el importe
-            importe_soles = (costo_promedio * item("cantidad"))
+            importe_soles = Math.Round(costo_promedio * item("cantidad"), 2, MidpointRounding.AwayFromZero)
             detalle.Importe_Soles = importe_soles
             ' The dollar amount is the soles amount divided by the exchange rate, e.g. 12.50 × 4 =
             ' 50.00 soles at 3.75 gives 13.33 dollars.
