@@ -164,7 +164,9 @@ Partial Public Class ParteEditMovInternos_BK
 
                     ' GetTempFileName creates its own empty file. Appending "_repx" yields a
                     ' separate path, which WriteAllText creates.
-                    Dim nombrearchivo As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+                    Dim archivo_base As String = My.Computer.FileSystem.GetTempFileName
+                    Dim nombrearchivo As String = archivo_base & "_repx"
+                    File.Delete(archivo_base)
 
                     ' The template text of the matching series row is copied to a temp file for
                     ' LoadLayout. If several rows match, the last one written is used. A row with
@@ -206,6 +208,7 @@ Partial Public Class ParteEditMovInternos_BK
 
 
                     End Select
+                    File.Delete(nombrearchivo)
 
                     ' "N" previews and "S" sends to the printer; any other value builds the report
                     ' but shows nothing. The same rule applies to both part reports below.
@@ -410,8 +413,8 @@ Partial Public Class ParteEditMovInternos_BK
                                     IgvDolares2 += (dr("costo_movimiento") / txtTipoCambio.EditValue) * (IGV / 100)
 
                                 ElseIf cbMoneda.EditValue = "02" Then
-                                    IgvSoles2 += (dr("costo_movimiento") * txtTipoCambio.EditValue) * (IGV / 100)
-                                    IgvDolares2 += dr("costo_movimiento") * (IGV / 100)
+                                    IgvSoles2 += dr("costo_movimiento") * (IGV / 100)
+                                    IgvDolares2 += dr("costo_movimientod") * (IGV / 100)
 
                                 End If
                             Next
@@ -442,15 +445,19 @@ Partial Public Class ParteEditMovInternos_BK
                                 dr_report("importe_total_soles") = (PU_Soles * ((IGV / 100) + 1))
                             End If
 
-                            ' This subtraction runs for both branches above. For a local order
+                            ' This subtraction runs only for a local order. For a local order
                             ' with subtotal 200 and 9 of exempt tax, the total is 236 - 9 = 227,
                             ' which is 200 plus the 27 tax.
-                            dr_report("importe_total_dolares") = dr_report("importe_total_dolares") - IgvDolares2
-                            dr_report("importe_total_soles") = dr_report("importe_total_soles") - IgvSoles2
+                            If Not BE_OrdenCabecera.Local_Exterior = "E" Then
+                                dr_report("importe_total_dolares") = dr_report("importe_total_dolares") - IgvDolares2
+                                dr_report("importe_total_soles") = dr_report("importe_total_soles") - IgvSoles2
+                            End If
                             dr_report("firma") = buscarFirma()
                             ds_Reporte.Tables(0).AcceptChanges()
                             Dim TB_Plantilla As New DataTable
-                            Dim nombrearchivo_Plantilla As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+                            Dim archivo_base_Plantilla As String = My.Computer.FileSystem.GetTempFileName
+                            Dim nombrearchivo_Plantilla As String = archivo_base_Plantilla & "_repx"
+                            File.Delete(archivo_base_Plantilla)
                             ' The ParteImprimir choice decides between the cost report and the
                             ' quantity-only report. Both read the same ds_Reporte.
                             If FormImprimir.Costos = True Then
@@ -481,6 +488,7 @@ Partial Public Class ParteEditMovInternos_BK
                                 Else
                                     File.WriteAllText(nombrearchivo_Plantilla, TB_Plantilla.Rows(0).Item("archivo"))
                                     Rpt_Reporte_Costo.LoadLayout(nombrearchivo_Plantilla)
+                                    File.Delete(nombrearchivo_Plantilla)
                                     Rpt_Reporte_Costo.SqlConnection1.ConnectionString = General.Conexion
                                     Rpt_Reporte_Costo.DataSource = ds_Reporte
 
@@ -515,6 +523,7 @@ Partial Public Class ParteEditMovInternos_BK
 
                                     File.WriteAllText(nombrearchivo_Plantilla, TB_Plantilla.Rows(0).Item("archivo"))
                                     Rpt_Reporte_Cantidad.LoadLayout(nombrearchivo_Plantilla)
+                                    File.Delete(nombrearchivo_Plantilla)
                                     Rpt_Reporte_Cantidad.SqlConnection1.ConnectionString = General.Conexion
                                     Rpt_Reporte_Cantidad.DataSource = ds_Reporte
 
