@@ -21,7 +21,7 @@ Partial Public Class ParteEditMovInternos_BK
             ' Movements that change the product code keep every spreadsheet row separate, so the
             ' import form is told not to add up quantities; all other movements ask it to sum
             ' them.
-            If cbMovimiento.GetColumnValue("flag_cambio_codigo") = "S" Then
+            If IIf(IsDBNull(cbMovimiento.GetColumnValue("flag_cambio_codigo")) = True, "N", cbMovimiento.GetColumnValue("flag_cambio_codigo")) = "S" Then
                 Form_Excel.flag_suma_cantidades = "N"
             Else
                 Form_Excel.flag_suma_cantidades = "S"
@@ -88,8 +88,10 @@ Partial Public Class ParteEditMovInternos_BK
                             End If
                         End If
 
-                        fila("costo_movimiento") = Kardex_BL.buscarCostoPorProductoMoneda(fila("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) * fila("cantidad")
-                        fila("costo_movimientod") = (Kardex_BL.buscarCostoPorProductoMoneda(fila("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) / txtTipoCambio.EditValue) * fila("cantidad")
+                        If cbMovimiento.GetColumnValue("flag_requiere_costo") <> "S" Then
+                            fila("costo_movimiento") = Kardex_BL.buscarCostoPorProductoMoneda(fila("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) * fila("cantidad")
+                            fila("costo_movimientod") = (Kardex_BL.buscarCostoPorProductoMoneda(fila("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue) / txtTipoCambio.EditValue) * fila("cantidad")
+                        End If
                     End If
 
                     TB.ImportRow(fila)
@@ -134,6 +136,7 @@ Partial Public Class ParteEditMovInternos_BK
         If Mensaje_Conf.Tag = "1" Then
             If Mensaje_Conf.Respuesta = True Then
                 btnAgregarVarios.Enabled = False
+                btnImportar.Enabled = False
                 btnNuevo.Enabled = False
                 btnGrabar.Enabled = False
                 btnSalir.Enabled = False
@@ -190,6 +193,7 @@ Partial Public Class ParteEditMovInternos_BK
         If Posicion >= TB.Rows.Count Then
             AlertControl1.Show(Me, "Exito", "El proceso de Reclaculo de Kardex se realizo con exito", "", My.Resources.ok)
             btnAgregarVarios.Enabled = True
+            btnImportar.Enabled = True
             btnNuevo.Enabled = True
             btnGrabar.Enabled = True
             btnSalir.Enabled = True
