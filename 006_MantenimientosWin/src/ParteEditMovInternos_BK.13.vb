@@ -5,14 +5,15 @@ Partial Public Class ParteEditMovInternos_BK
     Inherits DevExpress.XtraEditors.XtraForm
 
     Public Sub ImprimirTicket(ByVal Imprimir As Boolean)
-        Dim Total_Productos As Integer
+        Dim Total_Productos As Decimal
+        Dim objWriter As System.IO.StreamWriter = Nothing
         Try
             Dim Ancho As Integer = 40
             Randomize()
             ' The file name is the configured folder plus the text of a random fraction, for
             ' example "0.7055475.txt".
             Dim rutaTemporal As String = System.Configuration.ConfigurationManager.AppSettings("ruta_impresion_pos") & CStr(Rnd()) & ".txt"
-            Dim objWriter As System.IO.StreamWriter = System.IO.File.CreateText(rutaTemporal)
+            objWriter = System.IO.File.CreateText(rutaTemporal)
 
             objWriter.WriteLine(Definiciones.Centrar_Impresion(System.Configuration.ConfigurationManager.AppSettings("nombre_tienda_pos"), Ancho))
             objWriter.WriteLine("")
@@ -49,8 +50,8 @@ Partial Public Class ParteEditMovInternos_BK
                 ' never truncates, so a quantity wider than 5 characters pushes the line past 40.
                 If row("producto").ToString.Length > 33 Then
                     objWriter.WriteLine(row("producto").Substring(0, 33).ToString.PadRight(33) & "  " & Format(row("cantidad"), "n").PadLeft(5))
-                    ' The running total is an Integer, so with a fractional cantidad it is rounded
-                    ' to a whole number after each row. It counts units, not lines.
+                    ' The running total is a Decimal, so a fractional cantidad is kept. It counts
+                    ' units, not lines.
                     Total_Productos += row("cantidad")
                 Else
                     objWriter.WriteLine(row("producto").ToString.PadRight(33) & "  " & Format(row("cantidad"), "n").PadLeft(5))
@@ -94,6 +95,8 @@ Partial Public Class ParteEditMovInternos_BK
 
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", ex.Message)
+        Finally
+            If objWriter IsNot Nothing Then objWriter.Dispose()
         End Try
     End Sub
 
