@@ -193,6 +193,7 @@ Partial Public Class ParteEditMovInternos_BK
         End If
         If BE.Flag_consignacion = "S" Then
             AlertControl1.Show(Me, "Denegado", "No puede modificar un item que salio desde una Consignación.", "", My.Resources.problema)
+            e.Cancel = True
         Else
 
         End If
