@@ -441,7 +441,13 @@ Partial Public Class ParteEdit
             GridView1.BestFitColumns()
             cbAlmacen.Focus()
             validaUsuario()
+            ' validaPeriodo sets btnGrabar.Enabled either way, so saving stays off afterwards if an
+            ' earlier step had already turned it off.
+            Dim grabarHabilitado As Boolean = btnGrabar.Enabled
             validaPeriodo()
+            If Not grabarHabilitado Then
+                btnGrabar.Enabled = False
+            End If
             validaControles()
 
 

@@ -535,7 +535,13 @@ Partial Public Class ParteEditMovInternos
 
             validaUsuario()
 
+            ' validaPeriodo sets btnGrabar.Enabled either way, so saving stays off afterwards if an
+            ' earlier step had already turned it off.
+            Dim grabarHabilitado As Boolean = Me.btnGrabar.Enabled
             validaPeriodo()
+            If Not grabarHabilitado Then
+                Me.btnGrabar.Enabled = False
+            End If
 
         Catch ex As Exception
             ' Any failure skips every remaining setup step, including the grid binding and user

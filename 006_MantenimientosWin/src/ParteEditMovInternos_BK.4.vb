@@ -312,10 +312,14 @@ Partial Public Class ParteEditMovInternos_BK
             GridControl1.DataSource = TB
             Me.GridView1.BestFitColumns()
             cbAlmacen.Focus()
-            ' These checks run last, and validaPeriodo sets btnGrabar.Enabled either way, so its
-            ' result replaces what earlier steps set.
+            ' These checks run last. validaPeriodo sets btnGrabar.Enabled either way, so saving
+            ' stays off afterwards if an earlier step had already turned it off.
             validaUsuario()
+            Dim grabarHabilitado As Boolean = btnGrabar.Enabled
             validaPeriodo()
+            If Not grabarHabilitado Then
+                btnGrabar.Enabled = False
+            End If
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
@@ -379,11 +383,12 @@ Partial Public Class ParteEditMovInternos_BK
 
     End Sub
     Sub traerFrentes()
-        ' A failure here is ignored, and the frente list keeps its previous source.
+        ' A failure here is reported, and the frente list keeps its previous source.
         Try
             TBFrentes = Almacen_BL.almacenesFrentes(cbAlmacen.EditValue)
             cbFrentes.DataSource = TBFrentes
         Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
     ''' <summary>
