@@ -82,10 +82,10 @@ Partial Public Class ParteEditMovInternos_BK
             If ow.Tag = "1" Then
                 For Each Row As DataRow In ow.Filas
                     Dim Filas() As DataRow
-                    If IsDBNull(Row.Item("codigo_producto_conversion")) Or Row.Item("codigo_producto_conversion") = Nothing Then
+                    If IsDBNull(Row.Item("codigo_producto_conversion")) OrElse Row.Item("codigo_producto_conversion") = Nothing Then
                         Filas = TB.Select("codigo_producto='" & Row.Item("codigo_producto") & "'")
                     Else
-                        Filas = TB.Select("codigo_producto='" & Row.Item("codigo_producto") & "' and codigo_producto_conversion='" & Row.Item("codigo_producto") & "'")
+                        Filas = TB.Select("codigo_producto='" & Row.Item("codigo_producto") & "' and codigo_producto_conversion='" & Row.Item("codigo_producto_conversion") & "'")
                     End If
 
                     ' A product already in TB is not added twice. Its existing lines get more
@@ -141,7 +141,7 @@ Partial Public Class ParteEditMovInternos_BK
                                     NewRow.Item("precio_unitario") = costo_promedio
 
                                 Case "02"
-                                    NewRow.Item("costo_movimiento") = (costo_promedio * NewRow.Item("cantidad")) * txtTipoCambio.EditValue
+                                    NewRow.Item("costo_movimiento") = costo_promedio * NewRow.Item("cantidad")
                                     NewRow.Item("costo_movimientod") = (costo_promedio * NewRow.Item("cantidad")) / txtTipoCambio.EditValue
                                     NewRow.Item("precio_unitario") = costo_promedio / txtTipoCambio.EditValue
                             End Select
@@ -155,7 +155,7 @@ Partial Public Class ParteEditMovInternos_BK
                         costo_promedio = Kardex_BL.buscarCostoPorProductoMoneda(NewRow.Item("codigo_producto"), cbAlmacen.EditValue, cbMoneda.EditValue)
 
                         ' With cost 10, quantity 3 and exchange rate 3.5: "01" gives 30 local, 30
-                        ' / 3.5 ≈ 8.57 foreign and unit price 10. "02" gives 105 local, 8.57
+                        ' / 3.5 ≈ 8.57 foreign and unit price 10. "02" gives 30 local, 8.57
                         ' foreign and unit price ≈ 2.857. Any other currency code keeps the
                         ' earlier values. The exchange rate must be non-zero.
                         Select Case cbMoneda.EditValue
@@ -165,7 +165,7 @@ Partial Public Class ParteEditMovInternos_BK
                                 NewRow.Item("precio_unitario") = costo_promedio
 
                             Case "02"
-                                NewRow.Item("costo_movimiento") = (costo_promedio * NewRow.Item("cantidad")) * txtTipoCambio.EditValue
+                                NewRow.Item("costo_movimiento") = costo_promedio * NewRow.Item("cantidad")
                                 NewRow.Item("costo_movimientod") = (costo_promedio * NewRow.Item("cantidad")) / txtTipoCambio.EditValue
                                 NewRow.Item("precio_unitario") = costo_promedio / txtTipoCambio.EditValue
                         End Select
@@ -215,6 +215,7 @@ Partial Public Class ParteEditMovInternos_BK
                                 ' With no presentations, stock_cajas and stock_botellas are left
                                 ' unset.
                                 If TBPresentaciones.Rows.Count > 0 Then 'si tiene factor 
+                                    EntCajas = 0
                                     For Each z As DataRow In TBPresentaciones.Rows
                                         If z.Item("flag_predeterminado") <> "S" Then
                                             EntCajas += (Row.Item("stock_fecha") / z.Item("factor_alm_multiplica_por"))
@@ -253,7 +254,7 @@ Partial Public Class ParteEditMovInternos_BK
 
                                         If filasEnv.Length = 0 Then
                                             NewRow = TB.NewRow()
-                                            NewRow.Item("secuencia") = TB.Rows.Count + 1 + enter
+                                            NewRow.Item("secuencia") = TB.Rows.Count + 1
                                             Dim BeEnv As New Producto_BE
                                             If enter = 1 Then
                                                 BeEnv = Producto_BL.buscarCodigoEnvase(Row.Item("codigo_producto"), "B")
