@@ -46,8 +46,8 @@ Partial Public Class ParteEditMovInternos_BK
     Public Sub Grabar_Parte()
         BE.IdKardex = _IdRegistro
         BE.IdAlmacen = cbAlmacen.EditValue
-        ' Saves 0 while the editor has no previous value, otherwise the current number.
-        BE.Numero_Documento = IIf(txtNumero_documento.OldEditValue = Nothing, 0, txtNumero_documento.EditValue)
+        ' Saves 0 while the editor has no value, otherwise the current number.
+        BE.Numero_Documento = IIf(txtNumero_documento.EditValue = Nothing, 0, txtNumero_documento.EditValue)
         BE.Numero_Serie = IIf(cboSeries.EditValue = Nothing, 0, cboSeries.EditValue)
         BE.IdAuditoria = IdAuditoria
         BE.Codigo_Documento = _Codigo_Documento
