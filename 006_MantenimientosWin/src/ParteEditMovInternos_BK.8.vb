@@ -182,7 +182,7 @@ Partial Public Class ParteEditMovInternos_BK
             ' 3.70 the foreign amount is about 2.7027. The rate must not be zero.
             importe = Costo * row.Item("cantidad")
 
-            DetalleBE.Importe_Soles = importe
+            DetalleBE.Importe_Soles = Math.Round(importe, 2, MidpointRounding.AwayFromZero)
             ' Foreign amounts are not rounded on either line.
             DetalleBE.Importe_Dolares = importe / txtTipoCambio.EditValue
             DetVou.Add(DetalleBE)
@@ -209,8 +209,8 @@ Partial Public Class ParteEditMovInternos_BK
             DetalleBE.Tipo_Cambio = BEVou.Tipo_Cambio
             DetalleBE.Codigo_Moneda = BEVou.Codigo_Moneda
             DetalleBE.Moneda = BEVou.Moneda
-            ' Only the credit's local amount is rounded to two decimals, half away from zero. An
-            ' amount of 10.125 stays 10.125 on the debit and becomes 10.13 on the credit.
+            ' The local amount is rounded to two decimals, half away from zero, on both lines. An
+            ' amount of 10.125 becomes 10.13 on the debit and on the credit.
             DetalleBE.Importe_Soles = Math.Round(importe, 2, MidpointRounding.AwayFromZero)
             DetalleBE.Importe_Dolares = importe / txtTipoCambio.EditValue
             DetVou.Add(DetalleBE)
