@@ -96,6 +96,7 @@ Partial Public Class ParteEntradaDirecta
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse BackgroundWorker1.CancellationPending Then Exit Sub
         Actualizar_Fin()
     End Sub
 
