@@ -121,6 +121,7 @@ Public Class ParteMovInternos
     ''' never stopped.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Return
         Actualizar_Fin()
     End Sub
 
@@ -397,7 +398,7 @@ Public Class ParteMovInternos
 
                 If Almacen_Privilegio_BL.ValidarPrivilegios(GridView1.GetFocusedRowCellValue("idalmacen"), GridView1.GetFocusedRowCellValue("idmovimiento"), "D") Or System.Configuration.ConfigurationManager.AppSettings("usuario_id").Equals("Q") Then
 
-                    If GridView1.GetFocusedRowCellValue("codigo_estado") <> "05" Or (GridView1.GetFocusedRowCellValue("codigo_estado") = "05") Then
+                    If GridView1.GetFocusedRowCellValue("codigo_estado") <> "05" Then
 
                         Dim _IdDocumentoRef As Integer = GridView1.GetFocusedRowCellValue("idkardex_origen")
                         ' A transfer's entry is linked to its exit too, while the exit stands: the document it refers to, which names it as its destination.
@@ -444,9 +445,8 @@ Public Class ParteMovInternos
                                 ' Series 1, number 45 gives "001-0000045".
                                 RSerie = Serie.ToString("000") & "-" & _Numero_Documento.ToString("0000000")
 
-                                ' Passes the warehouse selected in the filter, not the row's
-                                ' idalmacen.
-                                If TelviZo.BusinessLogic.Kardex_BL.Anula(_IdKardex, _Auditoria, RSerie, cbAlmacen.EditValue, GridView1.GetFocusedRowCellValue("idvoucher")) Then
+                                ' Passes the row's idalmacen, the warehouse of the document.
+                                If TelviZo.BusinessLogic.Kardex_BL.Anula(_IdKardex, _Auditoria, RSerie, GridView1.GetFocusedRowCellValue("idalmacen"), GridView1.GetFocusedRowCellValue("idvoucher")) Then
                                     AlertControl1.Show(Me, "Anulado", "Se anulo el Parte de Entrada N°: " & _Documento,
                                                        "", My.Resources.ok)
                                     ' A transfer's exit takes its opposite entry (idkardex_destino) with it, as Partes de Salida does.
