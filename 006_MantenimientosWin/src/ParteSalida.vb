@@ -326,7 +326,7 @@ Public Class ParteSalida
                 ' flagged as received ("S") are left untouched here.
                 If Almacen_Privilegio_BL.ValidarPrivilegios(GridView1.GetFocusedRowCellValue("idalmacen"), GridView1.GetFocusedRowCellValue("idmovimiento"), "D") Or System.Configuration.ConfigurationManager.AppSettings("usuario_id").Equals("Q") Then
                     If GridView1.GetFocusedRowCellValue("flag_recepcionado") <> "S" Then
-                        If GridView1.GetFocusedRowCellValue("codigo_estado") <> "05" Or GridView1.GetFocusedRowCellValue("codigo_estado") = "05" Then
+                        If GridView1.GetFocusedRowCellValue("codigo_estado") <> "05" Then
 
                             Dim frmEli As New Mensaje_Confirmacion
                             frmEli.Titulo = "Anular"
