@@ -40,7 +40,9 @@ Partial Public Class ParteSalidaDirecta
     End Sub
 
     Private Sub GridControl1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridControl1.DoubleClick
-        Nuevo()
+        If btnNuevo.Visibility <> DevExpress.XtraBars.BarItemVisibility.Never Then
+            Nuevo()
+        End If
     End Sub
     Private Sub btnActualizar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnActualizar.ItemClick
         Actualizar()
@@ -55,9 +57,15 @@ Partial Public Class ParteSalidaDirecta
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
+        If BackgroundWorker1.CancellationPending Then
+            e.Cancel = True
+        End If
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed Then
+            Exit Sub
+        End If
         Actualizar_Fin()
     End Sub
 
