@@ -41,9 +41,20 @@ Partial Public Class PartesAlmacen
 
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Buscar_Inicio()
+        If Me.BackgroundWorker1.CancellationPending Then e.Cancel = True
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse e.Cancelled Then Exit Sub
+        If e.Error IsNot Nothing Then
+            BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            btnAnular.Enabled = True
+            btnBuscar.Enabled = True
+            btnImprimir.Enabled = True
+            chSepPendientes.Enabled = True
+            AlertControl1.Show(Me, "Error", e.Error.Message, "error", My.Resources.problema)
+            Exit Sub
+        End If
         Buscar_Fin()
     End Sub
 
