@@ -8,6 +8,7 @@ Partial Public Class PartesAlmacen
     Public Sub ImprimirTicket_IngresoAlmacen(ByVal Fecha As Date, ByVal NroDoc As Integer, _
                                                   ByVal Imprimir As Boolean)
 
+        Dim fs As StreamWriter = Nothing
         Try
             Dim Ancho As Integer = 40
             Dim total_prod As Integer
@@ -20,7 +21,6 @@ Partial Public Class PartesAlmacen
             ' so it must end with one.
             path_pdf = System.Configuration.ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
 
-            Dim fs As StreamWriter
             fs = File.CreateText(path_pdf)
             ' ESC ! selects the ESC/POS print mode for the store name only. ESC @ below resets the
             ' printer so the later lines print in the default mode.
@@ -105,7 +105,8 @@ Partial Public Class PartesAlmacen
         Catch ex As Exception
 
             ' Any failure, including file creation or a missing detail table, skips the rest of
-            ' the ticket and only shows the message.
+            ' the ticket; the file is closed and the message is shown.
+            If fs IsNot Nothing Then fs.Close()
             AlertControl1.Show(Me, "Error", ex.Message)
 
         End Try
@@ -118,6 +119,7 @@ Partial Public Class PartesAlmacen
     Public Sub ImprimirTicket_SalidaAlmacen(ByVal Fecha As Date, ByVal NroDoc As Integer, _
                                                   ByVal Imprimir As Boolean)
 
+        Dim fs As StreamWriter = Nothing
         Try
             Dim Ancho As Integer = 40
             Dim total_prod As Integer
@@ -127,7 +129,6 @@ Partial Public Class PartesAlmacen
             Dim path_pdf As String
             path_pdf = System.Configuration.ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
 
-            Dim fs As StreamWriter
             fs = File.CreateText(path_pdf)
             fs.WriteLine(Chr(27) + "!" + Chr(17))
 
@@ -194,6 +195,7 @@ Partial Public Class PartesAlmacen
 
         Catch ex As Exception
 
+            If fs IsNot Nothing Then fs.Close()
             AlertControl1.Show(Me, "Error", ex.Message)
 
         End Try
