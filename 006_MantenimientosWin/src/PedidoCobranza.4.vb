@@ -71,8 +71,8 @@ Partial Public Class PedidoCobranza
         For Each Fila In Tabla_FPV.Rows
 
             If Fila("codigo_forma_pagoventa") = "000" Then
-                Fila("importe") = Format(SCambio, "n")
-                Fila("importe_total") = Format(SCambio, "n")
+                Fila("importe") = -Format(SCambio, "n")
+                Fila("importe_total") = -Format(SCambio, "n")
 
                 Exit Sub
             End If
@@ -344,7 +344,13 @@ Partial Public Class PedidoCobranza
             WImporte = fila_T.Item("nc_importe_total")
         End If
         ' EliminarFPV deletes by movimiento, so this value groups the row for removal.
-        fila_T.Item("movimiento") = Tabla_FPV.Rows.Count + 1
+        Dim Ultimo_Movimiento As Integer = 0
+        For Each Fila_M As DataRow In Tabla_FPV.Rows
+            If Not IsDBNull(Fila_M.Item("movimiento")) AndAlso CInt(Fila_M.Item("movimiento")) > Ultimo_Movimiento Then
+                Ultimo_Movimiento = CInt(Fila_M.Item("movimiento"))
+            End If
+        Next
+        fila_T.Item("movimiento") = Ultimo_Movimiento + 1
         fila_T.Item("codigo_forma_pagoventa") = "004"
         fila_T.Item("codigo_moneda") = busDocRef.Tabla.Rows(0).Item("codigo_moneda")
         fila_T.Item("forma_pagoventa") = "PAGO CON NC/" & busDocRef.Tabla.Rows(0).Item("doc") & " " & busDocRef.Tabla.Rows(0).Item("moneda_abreviado")
