@@ -19,6 +19,7 @@ Partial Class Pedidos
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Pedidos))
         Dim StyleFormatCondition1 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
         Dim StyleFormatCondition2 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
@@ -31,7 +32,7 @@ Partial Class Pedidos
         Dim StyleFormatCondition9 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
         Dim StyleFormatCondition10 As DevExpress.XtraGrid.StyleFormatCondition = New DevExpress.XtraGrid.StyleFormatCondition()
         Me.colCodigoEstado = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar3 = New DevExpress.XtraBars.Bar()
         Me.btnNuevo = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnEditar = New DevExpress.XtraBars.BarLargeButtonItem()
@@ -46,7 +47,7 @@ Partial Class Pedidos
         Me.beProgreso = New DevExpress.XtraBars.BarEditItem()
         Me.RepositoryItemMarqueeProgressBar1 = New DevExpress.XtraEditors.Repository.RepositoryItemMarqueeProgressBar()
         Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
-        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController(Me.components)
         Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
@@ -87,7 +88,7 @@ Partial Class Pedidos
         Me.GridColumn21 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn23 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn22 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RepositoryItemMarqueeProgressBar1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -716,7 +717,7 @@ Partial Class Pedidos
         'GridColumn23
         '
         Me.GridColumn23.Caption = "Fecha Aprobación"
-        Me.GridColumn23.DisplayFormat.FormatString = "{dd/MM/yyyy hh:mm:ss}"
+        Me.GridColumn23.DisplayFormat.FormatString = "{0:dd/MM/yyyy HH:mm:ss}"
         Me.GridColumn23.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GridColumn23.FieldName = "fecha_aprobacion"
         Me.GridColumn23.Name = "GridColumn23"
