@@ -210,7 +210,9 @@ Public Class Pedidos
     Sub Exportar()
         ' The file is written in the Windows temp folder and opened with the program associated
         ' with .xls.
-        Dim fichero As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Familia_Productos.xls"
+        Dim temporal As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim fichero As String = temporal & "_Familia_Productos.xls"
+        My.Computer.FileSystem.DeleteFile(temporal)
         gvPedidos.ExportToXls(fichero)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(fichero)
@@ -246,7 +248,7 @@ Public Class Pedidos
                             ' IIf evaluates both branches, so a DBNull is turned into 0 before it
                             ' is compared. E-commerce orders are sent by IDORDER and IDECOMMERCE,
                             ' all others by idpedido.
-                            If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) Then
+                            If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDORDER")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) Then
                                 BLPedidos.envioAprobacion2(gvPedidos.GetFocusedRowCellValue("IDORDER"), gvPedidos.GetFocusedRowCellValue("IDECOMMERCE"), f.codigo_usuario)
 
                             Else
@@ -262,6 +264,7 @@ Public Class Pedidos
 
                             actualizar()
                         End If
+                        f.Dispose()
                     Else
                         AlertControl1.Show(Me, "Denegado", "El documento ya fue aprobado", "", My.Resources.problema)
                     End If
@@ -284,17 +287,22 @@ Public Class Pedidos
             anular()
         ElseIf gvPedidos.GetFocusedRowCellValue("codigo_estado") = "25" Then
             dt_Movimientos = BLPedidos.ValidacionPedidos(gvPedidos.GetFocusedRowCellValue("idpedido"))
+            Dim permitido As Boolean = True
             For Each dr In dt_Movimientos.Rows
                 ' A movement blocks voiding only if it was sent and is not in state 15. Unsent
                 ' movements ("N") allow it.
                 If dr("FLAG_ENVIADO") = "S" And dr("CODIGO_ESTADO") = "15" Then
-                    anular()
                 ElseIf dr("FLAG_ENVIADO") = "N" Then
-                    anular()
                 Else
-                    AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
+                    permitido = False
                 End If
             Next
+            If dt_Movimientos.Rows.Count = 0 Then
+            ElseIf permitido Then
+                anular()
+            Else
+                AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
+            End If
 
         Else
             AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
@@ -314,7 +322,7 @@ Public Class Pedidos
                 Dim Enviar As RabbitMQ.EnviarColaMQ
                 ' Orders with a nonzero IDECOMMERCE go through Anula2, which takes the e-commerce
                 ' keys. All other orders are voided by idpedido alone.
-                If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) Then
+                If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDORDER")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) Then
                     BLPedidos.Anula2(gvPedidos.GetFocusedRowCellValue("IDORDER"), gvPedidos.GetFocusedRowCellValue("IDECOMMERCE"), gvPedidos.GetFocusedRowCellValue("idpedido"), gvPedidos.GetFocusedRowCellValue("idauditoria"))
                 Else
                     BLPedidos.Anula(gvPedidos.GetFocusedRowCellValue("idpedido"), gvPedidos.GetFocusedRowCellValue("idauditoria"))
@@ -370,7 +378,7 @@ Public Class Pedidos
                 Entidad_Det.CODIGO_ESTADO = "01"
                 Entidad_Det.IMPORTE = dr("importe")
                 Entidad_Det.SKU_CLIENTE = dr("sku_cliente")
-                Entidad_Det.CANTIDAD_ATENDIDA = dr("cantidad_atendida")
+                Entidad_Det.CANTIDAD_ATENDIDA = 0
                 Entidad_Det.IDEMPRESA = dr("idempresa")
                 Detalles.Add(Entidad_Det)
             Next
@@ -394,15 +402,19 @@ Public Class Pedidos
         If gvPedidos.GetFocusedRowCellValue("codigo_estado") = "25" Then
 
             dt_Movimientos = BLPedidos.ValidacionPedidos(gvPedidos.GetFocusedRowCellValue("idpedido"))
+            Dim permitido As Boolean = True
             For Each dr In dt_Movimientos.Rows
                 If dr("FLAG_ENVIADO") = "S" And dr("CODIGO_ESTADO") = "15" Then
-                    cambiarEstado()
                 ElseIf dr("FLAG_ENVIADO") = "N" Then
-                    cambiarEstado()
                 Else
-                    AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
+                    permitido = False
                 End If
             Next
+            If permitido Then
+                cambiarEstado()
+            Else
+                AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
+            End If
         ElseIf gvPedidos.GetFocusedRowCellValue("codigo_estado") = "29" Then
             cambiarEstado()
         Else
