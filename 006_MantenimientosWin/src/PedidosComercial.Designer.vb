@@ -719,7 +719,7 @@ Partial Class PedidosComercial
         'GridColumn23
         '
         Me.GridColumn23.Caption = "Fecha Aprobación"
-        Me.GridColumn23.DisplayFormat.FormatString = "{dd/MM/yyyy hh:mm:ss}"
+        Me.GridColumn23.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
         Me.GridColumn23.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GridColumn23.FieldName = "fecha_aprobacion"
         Me.GridColumn23.Name = "GridColumn23"
