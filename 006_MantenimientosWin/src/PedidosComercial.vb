@@ -247,9 +247,12 @@ Public Class PedidosComercial
     End Sub
 
     Public Sub Exportar()
-        ' GetTempFileName creates an empty temporary file. The suffix makes the export a separate
-        ' file with an .xls extension, which Process.Start then opens with its associated program.
-        Dim RutaTmp As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Familia_Productos.xls"
+        ' GetTempFileName creates an empty temporary file, deleted once its name is taken. The suffix
+        ' makes the export a separate file with an .xls extension, which Process.Start then opens
+        ' with its associated program.
+        Dim RutaVacia As String = My.Computer.FileSystem.GetTempFileName().ToString
+        Dim RutaTmp As String = RutaVacia & "_Familia_Productos.xls"
+        My.Computer.FileSystem.DeleteFile(RutaVacia)
 
         gvPedidos.ExportToXls(RutaTmp)
 
@@ -292,7 +295,7 @@ Public Class PedidosComercial
                             ' Orders that carry both ecommerce identifiers are sent by IDORDER and
                             ' IDECOMMERCE. All other orders are sent by idpedido. A DBNull
                             ' identifier counts as 0.
-                            If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) <> 0 Then
+                            If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDORDER")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) <> 0 Then
                                 BLPedidos.envioAprobacion2(CInt(gvPedidos.GetFocusedRowCellValue("IDORDER")), CInt(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), frmEnvioAprobacion.codigo_usuario)
                             Else
                                 BLPedidos.envioAprobacion(CInt(gvPedidos.GetFocusedRowCellValue("idpedido")), frmEnvioAprobacion.codigo_usuario)
@@ -308,6 +311,7 @@ Public Class PedidosComercial
                             actualizar()
 
                         End If
+                        frmEnvioAprobacion.Dispose()
                     Else
                         AlertControl1.Show(Me, "Denegado", "El documento ya fue aprobado", "", My.Resources.problema)
                     End If
@@ -336,17 +340,23 @@ Public Class PedidosComercial
             'Aquellos pedidos en Estado Pendiente
 
             TbValidacionPedidos = BLPedidos.ValidacionPedidos(CStr(gvPedidos.GetFocusedRowCellValue("idpedido")))
-            ' Each validation row allows annulment if it was sent and is in state 15, or if it was
-            ' never sent. When no rows come back, nothing happens and no message is shown.
+            ' Annulment is allowed only if every validation row was sent and is in state 15, or
+            ' was never sent. When no rows come back, nothing happens and no message is shown.
+            Dim permitido As Boolean = True
             For Each drValidacionPedidos In TbValidacionPedidos.Rows
                 If drValidacionPedidos("FLAG_ENVIADO") = "S" And drValidacionPedidos("CODIGO_ESTADO") = "15" Then
-                    anular()
                 ElseIf drValidacionPedidos("FLAG_ENVIADO") = "N" Then
+                Else
+                    permitido = False
+                End If
+            Next
+            If TbValidacionPedidos.Rows.Count > 0 Then
+                If permitido Then
                     anular()
                 Else
                     AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
                 End If
-            Next
+            End If
 
         Else
             AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
@@ -370,7 +380,7 @@ Public Class PedidosComercial
 
                 ' The same ecommerce split as the approval path applies here. Both annul calls
                 ' also receive idauditoria.
-                If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) <> 0 Then
+                If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDORDER")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) <> 0 Then
                     BLPedidos.Anula2(CInt(gvPedidos.GetFocusedRowCellValue("IDORDER")), CInt(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), CInt(gvPedidos.GetFocusedRowCellValue("idpedido")), CInt(gvPedidos.GetFocusedRowCellValue("idauditoria")))
                 Else
                     BLPedidos.Anula(CInt(gvPedidos.GetFocusedRowCellValue("idpedido")), CInt(gvPedidos.GetFocusedRowCellValue("idauditoria")))
@@ -442,7 +452,7 @@ Public Class PedidosComercial
                     Detalle.CODIGO_ESTADO = "01"
                     Detalle.IMPORTE = dr("importe")
                     Detalle.SKU_CLIENTE = dr("sku_cliente")
-                    Detalle.CANTIDAD_ATENDIDA = dr("cantidad_atendida")
+                    Detalle.CANTIDAD_ATENDIDA = 0
                     Detalle.IDEMPRESA = dr("idempresa")
 
                     ListaDetalle.Add(Detalle)
@@ -473,18 +483,19 @@ Public Class PedidosComercial
         ' State 29 is returned without checks.
         If gvPedidos.GetFocusedRowCellValue("codigo_estado") = "25" Then
             TbValidacionPedidos = BLPedidos.ValidacionPedidos(CStr(gvPedidos.GetFocusedRowCellValue("idpedido")))
+            Dim permitido As Boolean = True
             For Each drValidacionPedidos In TbValidacionPedidos.Rows
                 If drValidacionPedidos("FLAG_ENVIADO") = "S" And drValidacionPedidos("CODIGO_ESTADO") = "15" Then
-                    cambiarEstado()
                 ElseIf drValidacionPedidos("FLAG_ENVIADO") = "N" Then
-                    cambiarEstado()
                 Else
-                    AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
+                    permitido = False
                 End If
             Next
 
-            If TbValidacionPedidos.Rows.Count = 0 Then
+            If permitido Then
                 cambiarEstado()
+            Else
+                AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
             End If
 
         ElseIf gvPedidos.GetFocusedRowCellValue("codigo_estado") = "29" Then

@@ -225,7 +225,9 @@ Public Class PedidosOnline
     ''' .xls.
     ''' </summary>
     Public Sub Exportar()
-        Dim rutaArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Familia_Productos.xls"
+        Dim rutaVacia As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim rutaArchivo As String = rutaVacia & "_Familia_Productos.xls"
+        My.Computer.FileSystem.DeleteFile(rutaVacia)
 
         gvPedidos.ExportToXls(rutaArchivo)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
@@ -272,7 +274,7 @@ Public Class PedidosOnline
 
                             actualizar()
                         End If
-
+                        frmE.Dispose()
                     Else
                         Me.AlertControl1.Show(Me, "Denegado", "El documento ya fue aprobado", "", My.Resources.problema)
                     End If
@@ -392,7 +394,7 @@ Public Class PedidosOnline
                     ' quantity.
                     detalle.IMPORTE = CType(row.Item("importe"), Decimal)
                     detalle.SKU_CLIENTE = CType(row.Item("sku_cliente"), String)
-                    detalle.CANTIDAD_ATENDIDA = CType(row.Item("cantidad_atendida"), Decimal)
+                    detalle.CANTIDAD_ATENDIDA = 0
                     detalle.IDEMPRESA = CType(row.Item("idempresa"), Integer)
                     ListaDetalles.Add(detalle)
                 End If
