@@ -63,7 +63,7 @@ Public Class PedidosECEnviadosTorbetor
 
         ' The timestamp stops at seconds, so two exports in the same second target the same file
         ' name.
-        Dim fileName As String = "C:\Torberio-Data\PedidosEC\PedidosEC_" + Format(Now, "ddMMyyyy hhmmss") + ".xlsx"
+        Dim fileName As String = "C:\Torberio-Data\PedidosEC\PedidosEC_" + Format(Now, "ddMMyyyy HHmmss") + ".xlsx"
         Dim optionsXlsEx As DevExpress.XtraPrinting.XlsxExportOptionsEx = New DevExpress.XtraPrinting.XlsxExportOptionsEx
 
         Util.LiberarMemoria()
