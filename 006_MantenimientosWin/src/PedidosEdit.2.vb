@@ -220,9 +220,9 @@ Partial Public Class PedidosEdit
             End If
             gcPedido.DataSource = TB
             gvPedido.BestFitColumns()
-            ' personaliza runs after the order has been loaded, so for the listed credentials it
-            ' overwrites the loaded IGV flag, currency, warehouse and payment term, even on an
-            ' existing order.
+            ' personaliza runs after the order has been loaded; for the listed credentials it
+            ' sets the default IGV flag, currency, warehouse and payment term only on a new
+            ' order.
             personaliza()
             ' OrdenaCampos(True) applies only when the customer option is selected and ClienteP is
             ' 0.
@@ -245,11 +245,13 @@ Partial Public Class PedidosEdit
                  TelviZo.BusinessEntities.General.eCredencial.newQuarobex
                 colEmpresa.Visible = True
                 colEmpresa.VisibleIndex = 8
-                chIncluyeIGV.EditValue = "N"
-                cbMoneda.ItemIndex = 0
-                cbAlmacen.ItemIndex = 0
-                ' This selects the second payment term, so the list needs at least two entries.
-                cbFormaPago.ItemIndex = 1
+                If Idpedido = 0 Then
+                    chIncluyeIGV.EditValue = "N"
+                    cbMoneda.ItemIndex = 0
+                    cbAlmacen.ItemIndex = 0
+                    ' This selects the second payment term, so the list needs at least two entries.
+                    cbFormaPago.ItemIndex = 1
+                End If
             Case Else
 
         End Select
