@@ -174,9 +174,9 @@ Partial Public Class PedidosEdit
 
     Public Sub guardar()
         Try
-            ' On invalid input this returns without showing mensajeError. Only the
-            ' delivery-address check alerts on its own.
-            If validar() Then : Exit Sub : End If
+            ' On invalid input this shows mensajeError and returns. The delivery-address check
+            ' also alerts on its own.
+            If validar() Then : AlertControl1.Show(Me, "Denegado", mensajeError, "", My.Resources.problema) : Exit Sub : End If
 
             ' Stock is reloaded just before the check so the save is judged on current figures
             ' rather than those loaded with the form.
@@ -188,6 +188,7 @@ Partial Public Class PedidosEdit
             End If
 
             preparar()
+            If rgCliente.SelectedIndex = 0 And cboAgencia3.EditValue = Nothing Then : Exit Sub : End If
 
             ' Idpedido 0 means a new order. Any other value updates the existing one.
             If Idpedido = 0 Then
