@@ -28,10 +28,10 @@ Partial Public Class GuiasPedidos
             TB.AcceptChanges()
 
             If ConfigurationManager.AppSettings("flag_salidaSinStock") = "N" Then
-                ' Stock is checked only for this one product code. It compares the row's
+                ' Stock is checked for every row shipped now. It compares the row's
                 ' atender_ahora column, the quantity shipped now. The first shortfall stops the
                 ' whole run before any guide is written.
-                For Each fi As DataRow In TB.Select("codigo_producto='P13MCPN927TOP30'")
+                For Each fi As DataRow In TB.Rows
                     Dim stock As Decimal = Kardex_BL.buscarStock(fi("codigo_producto"), cbAlmacen.EditValue)
                     If (stock < fi("atender_ahora")) Then
                         AlertControl1.Show(Me, "Denegado", "La cantidad del código: " & fi("codigo_producto") & " supero el stock disponible en el almacén.", "", My.Resources.problema)

@@ -40,7 +40,9 @@ Partial Public Class PedidosEdit
                 fila.Item("IMPORTE_IMPUESTO") = Bruto * 0.18
                 fila.Item("IMPORTE_TOTAL") = Bruto * 1.18
             Else
-                fila.Item("precio_publico") = fila.Item("precio_unitario")
+                If fila.Item("precio_publico") <> 0 Then
+                    fila.Item("precio_publico") = fila.Item("precio_unitario")
+                End If
                 Bruto = fila.Item("cantidad") * fila.Item("precio_publico")
                 _Bruto = Bruto * (fila.Item("porcentaje_descuento") / 100)
                 fila.Item("descuento") = _Bruto
@@ -74,11 +76,11 @@ Partial Public Class PedidosEdit
             Impuesto = Neto * (IGV / 100)
             Total = Neto + Impuesto
         Else
-            ' Total is taken before the global discount is subtracted, so in this branch the
-            ' discount changes Neto and Impuesto but not Total.
-            Total = Neto
+            ' Total is taken after the global discount is subtracted, so in this branch the
+            ' discount changes Neto, Impuesto and Total.
             Neto = (Neto / 1.18) - txtDescuentoGlobal.EditValue
             Impuesto = Neto * (IGV / 100)
+            Total = Neto + Impuesto
         End If
 
         txtImporteDescuento.EditValue = DBruto
@@ -179,14 +181,15 @@ Partial Public Class PedidosEdit
             ctrlSerie = New Documento_Serie_BE
 
             If ConfigurationManager.AppSettings("flag_salidaSinStock") = "N" Then
-                ' Only rows with this product code are checked against stock. The first shortfall
-                ' leaves without creating any document for this company.
-                Dim rows() As DataRow = Me.TB.Select("codigo_producto='P13MCPN927TOP30'")
+                ' The rows of this company still to be dispatched are checked against the quantity
+                ' dispatched below. The first shortfall leaves without creating any document for
+                ' this company.
+                Dim rows() As DataRow = Me.TB.Select("idempresa=" & idempresa & " and cantidad>(cantidad_atendida+atendido_almacen)")
                 For i = 0 To rows.Length - 1
                     Dim fila As DataRow = rows(i)
                     Dim stock As Decimal = Kardex_BL.buscarStock(fila("codigo_producto"), cbAlmacen.EditValue)
 
-                    If stock < fila("cantidad") Then
+                    If stock < fila("cantidad") - (fila("cantidad_atendida") + fila("atendido_almacen")) Then
                         AlertControl1.Show(Me, "Denegado", "La cantidad del código: " & fila("codigo_producto") & " supero el stock disponible en el almacén.", "", My.Resources.problema)
                         Exit Sub
                     Else
@@ -202,7 +205,7 @@ Partial Public Class PedidosEdit
             Kardex.Nombre = cboAuxiliar.Descripcion
             Kardex.Codigo_Moneda = "01"
             Kardex.Codigo_Estado = "09"
-            Kardex.Direccion_entrega = ""
+            If Kardex.Direccion_entrega Is Nothing Then Kardex.Direccion_entrega = ""
             Kardex.idempresa = idempresa
             Kardex.Codigo_Documento = "008"
             ' The next document number is the last exit number for this warehouse plus one.
