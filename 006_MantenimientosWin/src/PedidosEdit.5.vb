@@ -104,7 +104,7 @@ Partial Public Class PedidosEdit
 
     Private Sub cboAgencia3_EditValueChanged(sender As Object, e As System.EventArgs) Handles cboAgencia3.EditValueChanged
         ' The combined code is split only for customers on non-consignment orders.
-        If (rgCliente.SelectedIndex = 0 And cbPedidoTipo.EditValue <> 4) Then
+        If (rgCliente.SelectedIndex = 0 And cbPedidoTipo.EditValue <> 4) AndAlso cboAgencia3.EditValue IsNot Nothing Then
             BuscarValores(cboAgencia3.EditValue)
             cboUbigeo.Codigo = Ubigeo
             cboAgencia.Codigo = Agencia
