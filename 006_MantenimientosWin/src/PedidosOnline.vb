@@ -260,7 +260,7 @@ Public Class PedidosOnline
                             ' Orders with a non-zero IDECOMMERCE and a non-zero IDORDER are sent
                             ' by web order through envioAprobacion2. The rest are sent by
                             ' idpedido.
-                            If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) Then
+                            If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDORDER")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) Then
                                 BLPedidos.envioAprobacion2(gvPedidos.GetFocusedRowCellValue("IDORDER"), gvPedidos.GetFocusedRowCellValue("IDECOMMERCE"), frmE.codigo_usuario)
                             Else
                                 BLPedidos.envioAprobacion(gvPedidos.GetFocusedRowCellValue("idpedido"), frmE.codigo_usuario)
@@ -292,7 +292,7 @@ Public Class PedidosOnline
 
     ''' <summary>
     ''' Status 01 or 29 goes straight to anular. For status 25, each ValidacionPedidos row is
-    ''' checked, and anular runs once for every row that is either unsent (N) or sent with status
+    ''' checked, and anular runs once when every row is either unsent (N) or sent with status
     ''' 15. A status 25 order with no validation rows gets neither an action nor a message.
     ''' </summary>
     Private Sub btnAnular_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAnular.ItemClick
@@ -303,15 +303,20 @@ Public Class PedidosOnline
         ElseIf gvPedidos.GetFocusedRowCellValue("codigo_estado") = "25" Then
             dbDetalle = BLPedidos.ValidacionPedidos(gvPedidos.GetFocusedRowCellValue("idpedido"))
 
+            Dim permitido As Boolean = True
             For Each colFilaTB As DataRow In dbDetalle.Rows
-                If colFilaTB("FLAG_ENVIADO") = "S" And colFilaTB("CODIGO_ESTADO") = "15" Then
-                    anular()
-                ElseIf colFilaTB("FLAG_ENVIADO") = "N" Then
+                If Not ((colFilaTB("FLAG_ENVIADO") = "S" And colFilaTB("CODIGO_ESTADO") = "15") Or colFilaTB("FLAG_ENVIADO") = "N") Then
+                    permitido = False
+                    Exit For
+                End If
+            Next
+            If dbDetalle.Rows.Count > 0 Then
+                If permitido Then
                     anular()
                 Else
                     Me.AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
                 End If
-            Next
+            End If
         Else
             Me.AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
         End If
@@ -333,7 +338,7 @@ Public Class PedidosOnline
             frm.ShowDialog()
             If frm.Respuesta = True Then
 
-                If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) Then
+                If IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")), 0, gvPedidos.GetFocusedRowCellValue("IDECOMMERCE")) <> 0 And IIf(IsDBNull(gvPedidos.GetFocusedRowCellValue("IDORDER")), 0, gvPedidos.GetFocusedRowCellValue("IDORDER")) Then
                     BLPedidos.Anula2(gvPedidos.GetFocusedRowCellValue("IDORDER"), gvPedidos.GetFocusedRowCellValue("IDECOMMERCE"), gvPedidos.GetFocusedRowCellValue("idpedido"), gvPedidos.GetFocusedRowCellValue("idauditoria"))
                 Else
                     BLPedidos.Anula(gvPedidos.GetFocusedRowCellValue("idpedido"), gvPedidos.GetFocusedRowCellValue("idauditoria"))
@@ -420,15 +425,20 @@ Public Class PedidosOnline
         If gvPedidos.GetFocusedRowCellValue("codigo_estado") = "25" Then
             dbDetalle = BLPedidos.ValidacionPedidos(gvPedidos.GetFocusedRowCellValue("idpedido"))
 
+            Dim permitido As Boolean = True
             For Each colFilaTB As DataRow In dbDetalle.Rows
-                If colFilaTB("FLAG_ENVIADO") = "S" And colFilaTB("CODIGO_ESTADO") = "15" Then
-                    cambiarEstado()
-                ElseIf colFilaTB("FLAG_ENVIADO") = "N" Then
+                If Not ((colFilaTB("FLAG_ENVIADO") = "S" And colFilaTB("CODIGO_ESTADO") = "15") Or colFilaTB("FLAG_ENVIADO") = "N") Then
+                    permitido = False
+                    Exit For
+                End If
+            Next
+            If dbDetalle.Rows.Count > 0 Then
+                If permitido Then
                     cambiarEstado()
                 Else
                     Me.AlertControl1.Show(Me, "Denegado", "Pedido no se puede Modificar su estado", "", My.Resources.problema)
                 End If
-            Next
+            End If
 
             If dbDetalle.Rows.Count = 0 Then
                 cambiarEstado()
@@ -505,11 +515,12 @@ Public Class PedidosOnline
     ''' With no TBDet rows, the ticket prints with no header data, no lines and a total of 0.
     ''' </summary>
     Public Sub ImprimirTicket(ByVal Imprimir As Boolean, ByVal Almacen As String, ByVal idpedido As Integer)
+        Dim objWriter As System.IO.StreamWriter = Nothing
         Try
             Dim CantColumnas As Integer = 44
             Randomize()
             Dim Nombre_Archivo As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim objWriter As System.IO.StreamWriter = System.IO.File.CreateText(Nombre_Archivo)
+            objWriter = System.IO.File.CreateText(Nombre_Archivo)
             objWriter.WriteLine(Definiciones.Centrar_Impresion("EMPRESA DEMO S.A.C.", CantColumnas))
             objWriter.WriteLine(Definiciones.Centrar_Impresion("RUC : 20000000000", CantColumnas))
 
@@ -581,6 +592,10 @@ Public Class PedidosOnline
             End If
         Catch ex As Exception
             Me.AlertControl1.Show(Me, "Error", ex.Message)
+        Finally
+            If objWriter IsNot Nothing Then
+                objWriter.Dispose()
+            End If
         End Try
     End Sub
     ''' <summary>
