@@ -21,12 +21,15 @@ Public Class Percepciones
 
         Dim fr As New PercepcionesEdit
         fr.MdiParent = Me.MdiParent
+        AddHandler fr.FormClosed, AddressOf edicion_cerrada
         fr.Show()
-        If fr.Tag = "1" Then
+
+
+    End Sub
+    Private Sub edicion_cerrada(sender As Object, e As FormClosedEventArgs)
+        If CType(sender, Form).Tag = "1" Then
             actualizar()
         End If
-
-
     End Sub
     Public Sub editar()
         ' Double-clicking the grid also comes through here, so hiding btnEditar disables editing
@@ -37,10 +40,8 @@ Public Class Percepciones
                 Dim fr As New PercepcionesEdit
                 fr.Id = Me.gvPrincipal.GetFocusedRowCellValue("idtransaccion")
                 fr.MdiParent = Me.MdiParent
+                AddHandler fr.FormClosed, AddressOf edicion_cerrada
                 fr.Show()
-                If fr.Tag = "1" Then
-                    actualizar()
-                End If
             End If
         End If
     End Sub
@@ -65,13 +66,13 @@ Public Class Percepciones
     End Sub
     Public Sub eliminar()
 
-        If Me.gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If Me.gvPrincipal.GetFocusedRowCellValue("idtransaccion") <> Nothing Then
             Dim f As New Mensaje_Confirmacion
             f.Titulo = "Pregunta"
             f.Mensaje = "¿Esta seguro de eliminar el documento " & Me.gvPrincipal.GetFocusedRowCellValue("documento") & "?"
             f.ShowDialog()
             If f.Respuesta Then
-                If BL.eliminar(Me.gvPrincipal.GetFocusedRowCellValue("idpartida")) Then
+                If BL.eliminar(Me.gvPrincipal.GetFocusedRowCellValue("idtransaccion")) Then
                     AlertControl1.Show(Me, "Éxito", "Se elimino el registro.", "", My.Resources.accept)
                     actualizar()
                 Else
