@@ -20,6 +20,9 @@ Public Class PlanLista
     Dim msg_error As String
     Dim roles As String
     Dim BL As New Planeamiento_BL
+    Dim marca_filtro As String
+    Dim fecha_inicio_filtro As Object
+    Dim fecha_fin_filtro As Object
 #End Region
 
     Public Sub inicio()
@@ -162,9 +165,9 @@ Public Class PlanLista
                     Frm.Show()
                 End If
 
-                If Frm.Tag = "1" Then
-                    Me.actualizar()
-                End If
+                AddHandler Frm.FormClosed, Sub(s, ev)
+                                               If Frm.Tag = "1" Then Me.actualizar()
+                                           End Sub
             End If
         End If
     End Sub
@@ -220,6 +223,9 @@ Public Class PlanLista
         ' Disabling the filter controls and bar buttons stops a second refresh from starting while
         ' the worker is busy. RunWorkerAsync throws if it is called while already running.
         bloqueaBotones(False)
+        marca_filtro = cboMarca.Text
+        fecha_inicio_filtro = deFechaInicio.EditValue
+        fecha_fin_filtro = deFechaFin.EditValue
         hiloDatos.RunWorkerAsync()
     End Sub
 
@@ -245,7 +251,7 @@ Public Class PlanLista
         Try
             ' This runs on the worker thread. Errors are stored rather than shown, so that
             ' actualizar_fin reports them on the UI thread. On failure TB keeps its previous data.
-            TB = BL.TraerPlan(cboMarca.Text, CDate(deFechaInicio.EditValue), CDate(deFechaFin.EditValue))
+            TB = BL.TraerPlan(marca_filtro, CDate(fecha_inicio_filtro), CDate(fecha_fin_filtro))
         Catch ex As Exception
             msg_error = ex.Message
         End Try
@@ -492,7 +498,7 @@ Public Class PlanLista
         ' Only rows with an idorden above zero have a linked purchase order to open.
         If gvDetalle.GetFocusedRowCellValue("idorden") > 0 Then
             For Each Frm As Form In Me.MdiParent.MdiChildren
-                If Frm.Tag = "ORDEN-COMPRA-" & gvDetalle.GetFocusedRowCellValue("numero_orden") Then Frm.Focus() : Exit Sub
+                If Frm.Tag = "OC_" & gvDetalle.GetFocusedRowCellValue("numero_orden") Then Frm.Focus() : Exit Sub
             Next
             Dim f2 As New Tran_Orden_Compra_Edit
             f2.Id_Registro = gvDetalle.GetFocusedRowCellValue("idorden")
