@@ -71,10 +71,14 @@ Partial Public Class PlanListaRowData
     ''' </summary>
     Public Sub actualizar()
         '------------------------------------------
+        If hiloDatos.IsBusy Then
+            AlertControl1.Show(Me, "Se esta procesando una consulta previa.", "", My.Resources.problema)
+            Exit Sub
+        End If
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         ' DoWork runs actualizar_inicio on a pool thread and RunWorkerCompleted runs
-        ' actualizar_fin back on the UI thread. Calling this again while a load is still running
-        ' throws InvalidOperationException.
+        ' actualizar_fin back on the UI thread. A call made while a load is still running does
+        ' not start another one.
         hiloDatos.RunWorkerAsync()
         '------------------------------------------
     End Sub
