@@ -147,6 +147,30 @@ Public Class ComercialTests
         End Try
     End Sub
 
+    ''' <summary>A company saved with "No desea mailing" ticked and no birthday: neither an e-mail nor a birthday is stored (they were
+    ''' "N" for the customer and its contact, and "0000").</summary>
+    <Fact>
+    Public Sub ManClienteEditSinMailingNiCumpleanosNoGrabaCorreoNiCumpleanos()
+        Dim ruc = RucNuevo()
+        Try
+            Using pantalla As New Man_Cliente_Edit With {.Id_Registro = 0}
+                pantalla.Show()
+                Ctl(pantalla, "btnPerJuridica").Checked = True
+                Ctl(pantalla, "cbTipoDoc").EditValue = "01"
+                Ctl(pantalla, "txtNroDoc").EditValue = ruc
+                Ctl(pantalla, "txtRazonSocial").EditValue = "EMPRESA HC " & ruc
+                Ctl(pantalla, "txtDireccion").EditValue = "AV. HC 1"
+                Ctl(pantalla, "txtEmail").EditValue = "compras@hc.example"
+                Ctl(pantalla, "chkNoMailing").Checked = True
+                pantalla.Grabar()
+            End Using
+            Assert.Equal("N///", Ejecutar("SELECT p.flag_mailing || '/' || COALESCE(p.email1, '') || '/' || COALESCE(c.email1, '') || '/' || COALESCE(p.cumpleanio, '') " &
+                                          "FROM persona p JOIN persona_contacto c ON c.idpersona = p.idpersona WHERE p.numero_identidad = @n", "@n", ruc))
+        Finally
+            BorrarCliente(ruc)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub HDClienteEditMuestraYConservaLaCiudadYElFaxDelCliente()
         Dim ruc = RucNuevo()
@@ -198,6 +222,62 @@ Public Class ComercialTests
                 Assert.Single(CType(Campo(pantalla, "TB"), DataTable).Select("idpedido = " & BE.IDPEDIDO))
             End Using
         Finally
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+        End Try
+    End Sub
+
+    ''' <summary>Pedidos Comerciales' Clonar (answered Yes): the copy of an order already served is a new active order with nothing served
+    ''' (its line carried the 2 units served of the original).</summary>
+    <Fact>
+    Public Sub PedidoComercialClonadoNoTraeLoAtendidoDelOriginal()
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 3, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IDPEDIDO_TIPO = 3, .IMPORTE_TOTAL = 118,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .CANTIDAD_ATENDIDA = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118}})}
+        Assert.True(New Pedidos_BL().nuevo(BE))
+        Dim clon = BE.IDPEDIDO
+        Try
+            Using pantalla As New PedidosComercial, t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       ' Sí to the confirmation (Util.confirmacion).
+                                       For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                           f.DialogResult = DialogResult.Yes
+                                       Next
+                                   End Sub
+                pantalla.Show()
+                Ctl(pantalla, "gcPedidos").DataSource = New Pedidos_BL().traerPedidos(Nothing, Nothing, "a.idpedido = " & BE.IDPEDIDO)
+                t.Start()
+                pantalla.clonar()
+                clon = General.ListaDetMQ_Pedido.IDPEDIDO
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+            End Using
+            Assert.NotEqual(BE.IDPEDIDO, clon)
+            Assert.Equal(0D, CDec(Ejecutar("SELECT cantidad_atendida FROM pedido_detalle WHERE idpedido = @p", "@p", clon)))
+        Finally
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido IN (@p, @c)", "@p", BE.IDPEDIDO, "@c", clon)
+            Ejecutar("DELETE FROM pedido WHERE idpedido IN (@p, @c)", "@p", BE.IDPEDIDO, "@c", clon)
+        End Try
+    End Sub
+
+    ''' <summary>Pedidos' Anular (answered Sí) on an approved order (25) with one document not sent and one sent and not complete (15): it is
+    ''' refused and the order stays approved (the unsent document voided it before the other one refused it).</summary>
+    <Fact>
+    Public Sub PedidoConUnDocumentoEnviadoSinCompletarNoSeAnula()
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 3, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .IDPEDIDO_TIPO = 1, .IMPORTE_TOTAL = 118, .CODIGO_ESTADO = "25",
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 2, .PRECIO_UNITARIO = 59, .IMPORTE_TOTAL = 118}})}
+        Assert.True(New Pedidos_BL().nuevo(BE))
+        Ejecutar("INSERT INTO cabecera_documento (idpedido, flag_enviado, codigo_estado) VALUES (@p, 'N', '12'), (@p, 'S', '12')", "@p", BE.IDPEDIDO)
+        Try
+            Using pantalla As New Pedidos
+                pantalla.Show()
+                Ctl(pantalla, "gcPedidos").DataSource = New Pedidos_BL().traerPedidos(Nothing, Nothing, "a.idpedido = " & BE.IDPEDIDO)
+                Confirmando(Sub() Ctl(pantalla, "btnAnular").PerformClick())
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+            End Using
+            Assert.Equal("25", Ejecutar("SELECT codigo_estado FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO))
+        Finally
+            Ejecutar("DELETE FROM cabecera_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)
             Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
             Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
         End Try
@@ -433,6 +513,27 @@ Public Class ComercialTests
             Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM forma_pago_venta WHERE forma_pagoventa = @n AND imagen IS NULL", "@n", nombre)))
         Finally
             Ejecutar("DELETE FROM forma_pago_venta WHERE forma_pagoventa = @n", "@n", nombre)
+        End Try
+    End Sub
+
+    ''' <summary>Terceros: a third party opened as Man_Tercero's Editar opens it and saved again keeps the phone, contact and e-mail
+    ''' it has stored (the form has no field for them; they were saved blank).</summary>
+    <Fact>
+    Public Sub TerceroEditadoYGrabadoConservaSuTelefonoYCorreo()
+        Dim dni = CStr(New Random().Next(10000000, 99999999))
+        Dim id = Persona_BL.Nuevo(New Persona_BE With {.Persona = "TERCERO HC " & dni, .Apellido_Paterno = "TERCERO", .Apellido_Materno = "HC", .Nombres = dni,
+                                                       .Tipo_Identidad = "02", .Numero_Identidad = dni, .Flag_PNatural = "S", .Codigo_Estado = "01", .Direccion = "AV. UNO 1",
+                                                       .Telefono = "014445555", .Contacto = "ANA", .EMail1 = "ana@hc.pe"}, Definiciones.TipoPersona.Tercero)
+        Try
+            Using pantalla As New Man_Tercero_Edit
+                pantalla.Id_Registro = id
+                pantalla.Show()
+                Ctl(pantalla, "btnGrabar").PerformClick()
+            End Using
+            Assert.Equal("014445555 ANA ana@hc.pe", Ejecutar("SELECT telefono || ' ' || contacto || ' ' || email1 FROM persona WHERE idpersona = @p", "@p", id))
+        Finally
+            Ejecutar("DELETE FROM persona_tipo WHERE idpersona = @p", "@p", id)
+            Ejecutar("DELETE FROM persona WHERE idpersona = @p", "@p", id)
         End Try
     End Sub
 

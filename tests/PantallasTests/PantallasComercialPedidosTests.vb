@@ -306,6 +306,28 @@ Public Class PantallasComercialPedidosTests
     End Sub
 
     <Fact>
+    Public Sub MotorPromocionesEditReabreUnaPromocionConBanderasSinValor()
+        ' Only the season flag is set; the list and product flags are NULL, as the business layer stores the flags it is not given.
+        Dim id = CInt(Ejecutar("INSERT INTO motor_promocion (idtipo_promocion, descripcion, fecha_inicio, fecha_fin) VALUES (1, 'PROMO NULOS', CURRENT_DATE, CURRENT_DATE + 1) RETURNING idmotor"))
+        Try
+            Ejecutar("INSERT INTO motor_promocion_parametro (idmotor, idmotor_parametro, flag_temporadas, flag_lista_negra, flag_lista_productos, flag_tipocompra, flag_2do_producto) " &
+                     "VALUES (@m, 1, 'S', NULL, NULL, NULL, NULL)", "@m", id)
+            Dim temporada = CInt(Ejecutar("SELECT MIN(i.iditem) FROM caracteristica c JOIN caracteristica_item i ON i.idcaracteristica = c.idcaracteristica WHERE c.identificador = 'TEMPORADAS' AND i.codigo_estado = '01'"))
+            Ejecutar("INSERT INTO motor_promocion_parametro_caracteristica (idmotor, idmotor_parametro, valor) VALUES (@m, 1, @v)", "@m", id, "@v", CStr(temporada))
+            Using pantalla As New MotorPromocionesEdit With {.Id = id}
+                pantalla.Show()
+                Dim temporadas = DirectCast(pantalla.GetType().GetField("TBTemporadas", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable)
+                Assert.Equal({temporada}, temporadas.Select("ACTIVO = True").Select(Function(r) CInt(r("IDITEM"))).ToArray())
+                Assert.Equal("N", CStr(Ctl(pantalla, "chkFlag2doProducto").EditValue))
+            End Using
+        Finally
+            For Each t In {"motor_promocion_parametro_caracteristica", "motor_promocion_parametro", "motor_promocion"}
+                Ejecutar("DELETE FROM " & t & " WHERE idmotor = @m", "@m", id)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MotorPromocionesEditGrabaSoloLaSucursalYLaFormaDePagoMarcadas()
         Dim descripcion = "PROMO MARCADAS " & Now.Ticks
         Try
@@ -318,6 +340,8 @@ Public Class PantallasComercialPedidosTests
                 Dim campo = Function(n As String) DirectCast(pantalla.GetType().GetField(n, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable)
                 campo("TBListaSucursales").Select("IDSUCURSAL = 2")(0)("ACTIVO") = True
                 campo("TBListaFormaPago").Select("codigo_forma_pagoventa = '002'")(0)("ACTIVO") = True
+                ' A promotion outside a white list needs at least one parameter: manual.
+                Ctl(pantalla, "chkFlagManual").Checked = True
                 pantalla.GetType().GetMethod("Guardar", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pantalla, Nothing)
             End Using
             Dim id = Ejecutar("SELECT idmotor FROM motor_promocion WHERE descripcion = @d", "@d", descripcion)
@@ -437,6 +461,50 @@ Public Class PantallasComercialPedidosTests
             Assert.Equal({118D, 10D, 10D}, {BE.Detalles(0).IMPORTE_TOTAL, BE.Detalles(0).PORCENTAJE_DESCUENTO, BE.Detalles(0).DESCUENTO})   ' the line's discount was dropped
         End Using
     End Sub
+
+    ''' <summary>A line of 100.00 at prices without IGV ("Precios incl. IGV" unticked, S) comes to 118.00; a global discount of 5.00 (net)
+    ''' takes 5.90 off the order's total, as with prices with IGV (the total stayed 118.00 while net and IGV took the discount).</summary>
+    <Fact>
+    Public Sub PedidosEditConPreciosSinIGVQuitaElDescuentoGlobalDelTotal()
+        Using pantalla As New PedidosEdit
+            pantalla.Show()
+            Dim tb = Linea(100D)
+            pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+            Ctl(pantalla, "chIncluyeIGV").EditValue = "S"
+            Ctl(pantalla, "txtDescuentoGlobal").EditValue = 5D
+            pantalla.actualizaLabels()
+            Assert.Equal(118D, CDec(tb.Rows(0)("importe_total")))
+            Assert.Equal({95D, 17.1D, 112.1D}, {"txtImporteNeto", "txtImporteImpuesto", "txtImporteTotal"}.Select(Function(t) Decimal.Round(CDec(Ctl(pantalla, t).EditValue), 2)).ToArray())
+        End Using
+    End Sub
+
+    ''' <summary>A line marked free (flag_titulo S) at prices without IGV keeps its zeroed price: the order's total is 0.00 (the price came back
+    ''' from precio_unitario and the line was charged 118.00).</summary>
+    <Fact>
+    Public Sub PedidosEditConPreciosSinIGVNoCobraLaLineaGratuita()
+        Using pantalla As New PedidosEdit
+            pantalla.Show()
+            Dim tb = Linea(100D)
+            pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+            Ctl(pantalla, "gcPedido").DataSource = tb
+            Ctl(pantalla, "chIncluyeIGV").EditValue = "S"
+            Ctl(pantalla, "gvPedido").FocusedRowHandle = 0
+            Ctl(pantalla, "gvPedido").SetFocusedRowCellValue("flag_titulo", "S")
+            Assert.Equal({0D, 100D}, {CDec(tb.Rows(0)("importe_total")), CDec(tb.Rows(0)("precio_titulo"))})
+            Assert.Equal(0D, CDec(Ctl(pantalla, "txtImporteTotal").EditValue))
+        End Using
+    End Sub
+
+    ''' <summary>An order line as Agregar adds it: one unit of 1000100001 at the price given.</summary>
+    Private Shared Function Linea(precio As Decimal) As DataTable
+        Dim tb = New Pedidos_BL().traerDetallePorId(0).Clone()
+        tb.Rows.Add(tb.NewRow())
+        For Each c As DataColumn In tb.Columns
+            If c.DataType Is GetType(Decimal) Then tb.Rows(0)(c) = 0D Else If c.DataType Is GetType(String) Then tb.Rows(0)(c) = "N" Else If c.DataType Is GetType(Integer) Then tb.Rows(0)(c) = 0
+        Next
+        tb.Rows(0)("codigo_producto") = "1000100001" : tb.Rows(0)("cantidad") = 1D : tb.Rows(0)("precio_unitario") = precio : tb.Rows(0)("precio_publico") = precio
+        Return tb
+    End Function
 
     <Fact>
     Public Sub ClienteEditGrabaATortevexConSusLocales()

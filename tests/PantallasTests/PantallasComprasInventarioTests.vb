@@ -527,6 +527,103 @@ Public Class PantallasComprasInventarioTests
         Next
     End Sub
 
+    ''' <summary>A saved AJUSTE POR INVENTARIO (SALIDA) (movement 6, which generates an accounting voucher) opened in ParteEdit (Editar) and Grabar
+    ''' answered No: nothing is saved, and the parte is not marked as having its voucher.</summary>
+    <Fact>
+    Public Sub ParteNoGrabadoNoSeMarcaConVoucher()
+        Dim parte = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 6, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now,
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Codigo_UniMed = "01", .Partida = "", .Cantidad = 2, .Precio_Unitario = 50, .Costo_Movimiento = 100}})},
+            Nothing, Nothing, Nothing, Nothing)
+        Try
+            Using pantalla As New ParteEdit With {.IdRegistro = parte, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 2}, t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                           f.Aceptar(False)
+                                       Next
+                                   End Sub
+                pantalla.Show()
+                t.Start()
+                pantalla.Grabar()
+            End Using
+            Assert.Equal("N", CStr(Ejecutar("SELECT COALESCE(flag_voucher, 'N') FROM kardex WHERE idkardex = @k", "@k", parte)))
+        Finally
+            Kardex_BL.eliminar(parte)
+        End Try
+    End Sub
+
+    ''' <summary>Partes de Salida (206), Nuevo in ALMACEN TIENDA, an AJUSTE POR INVENTARIO (SALIDA) of one line whose proposed number is cleared and
+    ''' the next one typed: Grabar saves the parte with the number typed.</summary>
+    <Fact>
+    Public Sub ParteGrabadoConElNumeroTecleado()
+        Dim tecleado = 0, grabado = 0
+        PantallasDistribucionTests.Eligiendo(Sub()
+                                                 Using pantalla As New ParteEdit With {.IdRegistro = 0, .Codigo_Documento = "008", .idalmacen = 2, .origenForm = 2}
+                                                     pantalla.Show()
+                                                     Ctl(pantalla, "cbAlmacen").EditValue = 1
+                                                     Ctl(pantalla, "cbAlmacen").EditValue = 2
+                                                     Ctl(pantalla, "cbMovimiento").EditValue = 6
+                                                     Ctl(pantalla, "btnNuevo").PerformClick()
+                                                     tecleado = CInt(Ctl(pantalla, "txtNumero_documento").EditValue) + 1
+                                                     Ctl(pantalla, "txtNumero_documento").EditValue = Nothing
+                                                     Ctl(pantalla, "txtNumero_documento").EditValue = tecleado
+                                                     pantalla.Grabar()
+                                                     grabado = CInt(Ejecutar("SELECT numero_documento FROM kardex WHERE idkardex = @k", "@k", pantalla.IdRegistro))
+                                                 End Using
+                                             End Sub)
+        Assert.Equal(tecleado, grabado)
+    End Sub
+
+    ''' <summary>Partes de Salida (206), Nuevo in ALMACEN PRINCIPAL, an AJUSTE POR INVENTARIO (SALIDA) of 4 units picked in the product list: Grabar
+    ''' saves the line at the warehouse's average cost, as Mov. Internos values its lines.</summary>
+    <Fact>
+    Public Sub ParteDeSalidaGrabaSusLineasAlCostoPromedio()
+        Dim costo = 4D * Kardex_BL.buscarCostoPorProductoMoneda("1000100002", 1, "01")
+        Assert.NotEqual(0D, costo)
+        Dim parte = 0
+        PantallasDistribucionTests.Eligiendo(Sub()
+                                                 Using pantalla As New ParteEdit With {.IdRegistro = 0, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 2}
+                                                     pantalla.Show()
+                                                     Ctl(pantalla, "cbMovimiento").EditValue = 6
+                                                     Ctl(pantalla, "btnNuevo").PerformClick()
+                                                     pantalla.Grabar()
+                                                     parte = pantalla.IdRegistro
+                                                 End Using
+                                             End Sub)
+        Assert.NotEqual(0, parte)
+        Assert.Equal(costo, CDec(Ejecutar("SELECT costo_movimiento FROM detalle_kardex WHERE idkardex = @k", "@k", parte)))
+    End Sub
+
+    ''' <summary>Partes de Salida (206) and Mov. Internos (199), on ALMACEN PRINCIPAL: a transfer's exit voided with Anular [F3], answered Sí, then
+    ''' Anular again on its voided row: the second is denied as already voided, with no Error, and the document's audit trail holds one void.</summary>
+    <Fact>
+    Public Sub ParteAnuladoNoSeAnulaOtraVez()
+        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the lists colour their rows by them
+        For Each formulario In {"ParteSalida", "ParteMovInternos"}
+            Dim parte = Transferencia(1)
+            Try
+                Using principal As New Principal
+                    principal.Show()
+                    Dim lista As Form = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = formulario))
+                    Terminado(Ctl(lista, "BackgroundWorker1"))
+                    Ctl(lista, "cbAlmacen").EditValue = 1
+                    Dim antes = Errores()
+                    For vez = 1 To 2
+                        Ctl(lista, "btnBuscar").PerformClick()
+                        Terminado(Ctl(lista, "BackgroundWorker1"))
+                        Dim tb = DirectCast(Ctl(lista, "GridControl2").DataSource, DataTable)
+                        Ctl(lista, "GridView1").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idkardex = " & parte)(0))
+                        Confirmando(Sub() Ctl(lista, "btnAnular").PerformClick())
+                        Terminado(Ctl(lista, "BackgroundWorker1"))
+                    Next
+                    Assert.Empty(Errores().Except(antes))
+                End Using
+                Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM auditoria_movimiento WHERE idauditoria = (SELECT idauditoria FROM kardex WHERE idkardex = @k) AND estado = 'ANULACION'", "@k", parte)))
+            Finally
+                Kardex_BL.eliminar(Ejecutar("SELECT idkardex FROM kardex WHERE idkardex_referencia = @k", "@k", parte)) : Kardex_BL.eliminar(parte)
+            End Try
+        Next
+    End Sub
+
     ''' <summary>Mov. Internos (199) and Partes de Salida (206, as it runs under Talratro, its credential 111), Nuevo in ALMACEN PRINCIPAL, an AJUSTE POR
     ''' INVENTARIO (SALIDA) whose lines are brought in by Importar from a sheet of codigo_producto and cantidad (two rows): Grabar, answered Sí, saves
     ''' the parte with both lines, and the screen, opened and opened again on the saved parte, shows them with no Error (issue 192).</summary>
@@ -608,6 +705,31 @@ Public Class PantallasComprasInventarioTests
         Finally
             General.CredencialSistema = credencial
             Kardex_BL.eliminar(Ejecutar("SELECT idkardex FROM kardex WHERE idkardex_referencia = @k", "@k", parte)) : Kardex_BL.eliminar(parte)
+        End Try
+    End Sub
+
+    ''' <summary>Mov. Internos (199), a saved AJUSTE POR INVENTARIO (SALIDA) of ALMACEN PRINCIPAL opened again: Grabar answered No saves nothing,
+    ''' and the parte is not marked as having its accounting voucher.</summary>
+    <Fact>
+    Public Sub ParteNoGrabadoNoGeneraSuVoucher()
+        Dim id = Kardex_BL.Nuevo(New Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "008", .IdMovimiento = 6, .Codigo_Moneda = "01", .Tipo_Cambio_Almacen = 3.5D, .Fecha = Now,
+            .Detalles = New List(Of Kardex_BE.DetalleBE)({New Kardex_BE.DetalleBE With {.Codigo_Producto = "6000100002", .Codigo_UniMed = "01", .Partida = "", .Cantidad = 1}})}, Nothing, Nothing, Nothing, Nothing)
+        Try
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                           f.Aceptar(False)
+                                       Next
+                                   End Sub
+                t.Start()
+                Using pantalla As New ParteEditMovInternos With {.IdRegistro = id, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 1}
+                    pantalla.Show()
+                    pantalla.Grabar()
+                End Using
+            End Using
+            Assert.NotEqual("S", Convert.ToString(Ejecutar("SELECT flag_voucher FROM kardex WHERE idkardex = @k", "@k", id)))
+        Finally
+            Kardex_BL.eliminar(id)
         End Try
     End Sub
 

@@ -253,4 +253,21 @@ Public Class PantallasDistribucionTests
         End Using
     End Sub
 
+    ''' <summary>Distribución: Grabar on a new distribution order (OrdenDistribucionEdit) with no seller chosen is refused and writes no
+    ''' order.</summary>
+    <Fact>
+    Public Sub Orden_de_distribucion_sin_vendedor_no_se_graba()
+        Dim ultimo = CInt(Ejecutar("SELECT COALESCE(MAX(iddistribucion), 0) FROM orden_distribucion"))
+        Try
+            Using pantalla As New OrdenDistribucionEdit
+                pantalla.Show()
+                Confirmando(Sub() Ctl(pantalla, "btnGuardar").PerformClick())
+                Assert.Equal(0, pantalla.Iddistribucion)
+            End Using
+            Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM orden_distribucion WHERE iddistribucion > @u AND COALESCE(idvendedor, 0) = 0", "@u", ultimo)))
+        Finally
+            Ejecutar("DELETE FROM orden_distribucion WHERE iddistribucion > @u AND COALESCE(idvendedor, 0) = 0", "@u", ultimo)
+        End Try
+    End Sub
+
 End Class

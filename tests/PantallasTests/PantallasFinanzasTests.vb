@@ -1142,4 +1142,32 @@ Public Class PantallasFinanzasTests
         Assert.Equal(Math.Round(2 * promedio, 6), CDec(Ejecutar("SELECT d.costo_movimientod FROM detalle_kardex d JOIN cabecera_documento c ON c.idkardex = d.idkardex WHERE c.idtransaccion = @t", "@t", id)))
     End Sub
 
+    ''' <summary>Caja > Movimientos de caja: a Fondo Caja movement (MovimientoCajaEdit, saved as direction I with concept 07), reopened as
+    ''' Con_Movimiento_Cuenta_Banco opens it and saved again, stays a Fondo Caja.</summary>
+    <Fact>
+    Public Sub Movimiento_de_caja_fondo_caja_reabierto_sigue_siendo_fondo_caja()
+        Dim glosa = "FONDO CAJA " & Now.Ticks
+        Try
+            Using pantalla As New MovimientoCajaEdit
+                pantalla.Show()
+                Ctl(pantalla, "rgTipoMov").EditValue = "FC"
+                Ctl(pantalla, "txtGlosa").EditValue = glosa
+                Ctl(pantalla, "txtImporte").EditValue = 80D
+                pantalla.Grabar()
+            End Using
+            Dim banco = CStr(Ejecutar("SELECT codigo_banco FROM movimiento_cuenta_banco WHERE descripcion = @g", "@g", glosa))
+            Dim cuenta = CStr(Ejecutar("SELECT cuenta_banco FROM movimiento_cuenta_banco WHERE descripcion = @g", "@g", glosa))
+            Dim id = CInt(Ejecutar("SELECT movimiento FROM movimiento_cuenta_banco WHERE descripcion = @g", "@g", glosa))
+            Assert.Equal("07", CStr(Ejecutar("SELECT codigo_concepto_movimiento FROM movimiento_cuenta_banco WHERE descripcion = @g", "@g", glosa)))
+            Using pantalla As New MovimientoCajaEdit With {.Codigo_Banco = banco, .Cuenta_Banco = cuenta, .Id_Registro = id}
+                pantalla.Show()
+                pantalla.Grabar()
+            End Using
+            Assert.Equal("07", CStr(Ejecutar("SELECT codigo_concepto_movimiento FROM movimiento_cuenta_banco WHERE codigo_banco = @b AND cuenta_banco = @c AND movimiento = @id",
+                                             "@b", banco, "@c", cuenta, "@id", id)))
+        Finally
+            Ejecutar("DELETE FROM movimiento_cuenta_banco WHERE descripcion = @g", "@g", glosa)
+        End Try
+    End Sub
+
 End Class

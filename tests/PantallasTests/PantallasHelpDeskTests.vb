@@ -59,4 +59,18 @@ Public Class PantallasHelpDeskTests
         End Using
     End Sub
 
+    ''' <summary>A ticket's expense (Man_Incidente_Ticket_Gastos) of 100 changed to dollars ("02"): its amounts follow the currency, 100 in
+    ''' dollars and 100 at the rate in soles, though "01" and "02" share the rate of "02".</summary>
+    <Fact>
+    Public Sub Gasto_del_ticket_cambiado_a_dolares_da_sus_importes_en_dolares()
+        Using dialogo As New Man_Incidente_Ticket_Gastos
+            dialogo.Show()
+            Ctl(dialogo, "txtImporteTotal").EditValue = 100D
+            Ctl(dialogo, "cbMoneda").EditValue = "02"
+            Dim tc = CDec(Ctl(dialogo, "txtTipoCambio").EditValue)
+            Assert.True(tc > 0)
+            Assert.Equal(100D * tc & " 100", CDec(Ctl(dialogo, "txtImporteMN").EditValue) & " " & CDec(Ctl(dialogo, "txtImporteME").EditValue))
+        End Using
+    End Sub
+
 End Class

@@ -66,6 +66,27 @@ Public Class PantallasITests
     End Sub
 
     <Fact>
+    Public Sub PercepcionesEliminaElDocumentoElegido()
+        ' A perception document (PER, 040) of today: the list shows it and Eliminar, answered Si, deletes it.
+        Dim doc = CInt(Ejecutar("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, " &
+                                "nombre, importe_total, codigo_moneda, tipo_cambio, codigo_estado, flag_pos) VALUES (1, 1, '040', 1, 91, 'P001-91', @f, 'CLIENTE PRUEBA', 20, '01', 3.75, '01', 'N') " &
+                                "RETURNING idtransaccion", "@f", Now.Date))
+        Try
+            Using pantalla As New Percepciones
+                pantalla.Show()
+                Terminado(Ctl(pantalla, "hiloDatos"))
+                Dim tb = DirectCast(Ctl(pantalla, "gcPrincipal").DataSource, DataTable)
+                Ctl(pantalla, "gvPrincipal").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idtransaccion = " & doc)(0))
+                Confirmando(Sub() Ctl(pantalla, "btnEliminar").PerformClick())
+                Terminado(Ctl(pantalla, "hiloDatos"))
+            End Using
+            Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion = @d", "@d", doc)))
+        Finally
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @d", "@d", doc)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AnalisisMayoristaOfreceTodosLosVendedores()
         Using pantalla As New AnalisisMayorista
             pantalla.Show()

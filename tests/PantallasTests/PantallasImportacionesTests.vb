@@ -84,4 +84,42 @@ Public Class PantallasImportacionesTests
         End Try
     End Sub
 
+    ''' <summary>Compras > Packing List: Activar on a packing list in status 02 moves that packing list to status 01.</summary>
+    <Fact>
+    Public Sub Packing_list_inactivo_se_activa()
+        Dim BL As New TelviZo.BusinessLogic.PackingList_BL
+        Dim BE As New TelviZo.BusinessEntities.PackingList_BE With {.IdPersona = 2, .Fecha_Emision = Today, .glosa = "PACKING ACTIVAR " & Now.Ticks, .Codigo_estado = "02"}
+        BL.nuevo(BE, BL.traerComprasPackingOrden(0), BL.traerComprasPackingDetalle(0), BL.traerComprasPackingBultos(0))
+        Try
+            Using pantalla As New PackingList
+                pantalla.Show()
+                Terminado(Ctl(pantalla, "hiloDatos"))
+                Dim vista = Ctl(pantalla, "gvPrincipal")
+                Dim fila = Enumerable.Range(0, vista.RowCount).First(Function(h) CInt(vista.GetRowCellValue(h, "idpacking")) = BE.IdPacking)
+                vista.FocusedRowHandle = fila
+                Confirmando(Sub() Ctl(pantalla, "btnActivar").PerformClick())
+                Terminado(Ctl(pantalla, "hiloDatos"))
+            End Using
+            Assert.Equal("01", CStr(Ejecutar("SELECT codigo_estado FROM compras_packing WHERE idpacking = @id", "@id", BE.IdPacking)))
+        Finally
+            Ejecutar("DELETE FROM compras_packing WHERE idpacking = @id", "@id", BE.IdPacking)
+        End Try
+    End Sub
+
+    ''' <summary>Compras > Packing List: Grabar on a new packing list with no supplier chosen warns and writes no packing list.</summary>
+    <Fact>
+    Public Sub Packing_list_sin_proveedor_no_se_graba()
+        Dim ultimo = CInt(Ejecutar("SELECT COALESCE(MAX(idpacking), 0) FROM compras_packing"))
+        Try
+            Using pantalla As New PackingListEdit
+                pantalla.Show()
+                Ctl(pantalla, "txtGlosa").EditValue = "PACKING SIN PROVEEDOR"
+                Ctl(pantalla, "btnNuevo").PerformClick()
+            End Using
+            Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM compras_packing WHERE idpacking > @u AND COALESCE(idpersona, 0) = 0", "@u", ultimo)))
+        Finally
+            Ejecutar("DELETE FROM compras_packing WHERE idpacking > @u AND COALESCE(idpersona, 0) = 0", "@u", ultimo)
+        End Try
+    End Sub
+
 End Class

@@ -397,6 +397,25 @@ Public Class PantallasInventarioReposicionTests
                                          "FROM reposicion_detalle d JOIN reposicion_cabecera c ON c.idreposicion = d.idreposicion WHERE d.codigo_producto = @p", "@p", p))
     End Function
 
+    ''' <summary>Parametro Maximo > Editar (Man_ParametroMax_Edit with the row's store and product) with a new maximum and Grabar: the
+    ''' stored minimum comes in with the record and is saved back (its field stayed empty, so the save was refused).</summary>
+    <Fact>
+    Public Sub ParametroMaximoEditadoConservaSuMinimo()
+        Const borrar = "DELETE FROM parametro_maximo WHERE idlocal = 11 AND codigo_producto = '1000100001'"
+        Ejecutar(borrar)
+        Ejecutar("INSERT INTO parametro_maximo (idlocal, codigo_producto, parametro_maximo, parametro_minimo) VALUES (11, '1000100001', 20, 5)")
+        Try
+            Using pantalla As New Man_ParametroMax_Edit With {.Id_Local = 11, .Codigo_Producto = "1000100001"}
+                pantalla.Show()
+                Ctl(pantalla, "txtParametroMaximo").EditValue = "30"
+                pantalla.Grabar()
+            End Using
+            Assert.Equal("30/5", Ejecutar("SELECT CAST(parametro_maximo AS int) || '/' || CAST(parametro_minimo AS int) FROM parametro_maximo WHERE idlocal = 11 AND codigo_producto = '1000100001'"))
+        Finally
+            Ejecutar(borrar)
+        End Try
+    End Sub
+
     ''' <summary>Importar Reposiciones > Plantilla writes the template's columns, not those of the transfer list its grid was designed with.</summary>
     <Fact>
     Public Sub PlantillaDeImportarReposicionesLlevaSusColumnas()

@@ -158,6 +158,91 @@ Public Class PantallasProductoTests
         End Try
     End Sub
 
+    ''' <summary>Productos (432): a product saved with no second description (Producto_BL.Nuevo leaves producto2 NULL) opened as Editar
+    ''' opens it saves again (validar read the empty field as Nothing and threw, so the save stopped on the support alert).</summary>
+    <Fact>
+    Public Sub ManProductoEditGrabaOtraVezUnProductoSinSegundaDescripcion()
+        Dim cod = "PS" & (Now.Ticks Mod 100000000).ToString
+        Try
+            TelviZo.BusinessLogic.Producto_BL.Nuevo(New Producto_BE With {.Codigo_Producto = cod, .Producto = "POLO FINA", .Codigo_UniMed = "01", .Codigo_Categoria = "1",
+                .Codigo_Linea = "2", .Codigo_SubLinea = "1", .Tipo_Producto = 1})
+            Using pantalla As New Man_Producto_Edit
+                pantalla.Id_Registro = cod
+                pantalla.Show()
+                Ctl(pantalla, "btnGrabar").PerformClick()
+                Assert.Equal("1", pantalla.Tag)
+            End Using
+        Finally
+            Ejecutar("DELETE FROM torberio_queue.dbo.QUEUE_MQ WHERE queue LIKE 'productos_up%' AND txt LIKE @t", "@t", "%""Codigo_Producto"":""" & cod & """%")
+            Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", "@c", cod)
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", cod)
+        End Try
+    End Sub
+
+    ''' <summary>Under the BarCode credential a new product is not saved with a barcode another product already holds (1000100001's):
+    ''' the duplicate lookup was skipped for a new product, and the repeated barcode was saved.</summary>
+    <Fact>
+    Public Sub ManProductoEditNoGrabaUnProductoNuevoConElCodigoDeBarrasDeOtro()
+        Dim credencial = General.CredencialSistema, cod As String = Nothing
+        Try
+            General.CredencialSistema = General.eCredencial.BarCode
+            Using pantalla As New Man_Producto_Edit
+                pantalla.Id_Registro = ""
+                pantalla.Show()
+                Ctl(pantalla, "txtNombreProducto").EditValue = "PRUEBA BARRAS"
+                Ctl(pantalla, "cbUnidadMedida").EditValue = "01"
+                Ctl(pantalla, "cbCategoria").EditValue = 1
+                Ctl(pantalla, "cbLinea").EditValue = 2
+                Ctl(pantalla, "cbSubLinea").EditValue = 1
+                Ctl(pantalla, "cbTipoProducto").EditValue = 1
+                Ctl(pantalla, "txtCodBarras").EditValue = "7750000000011"
+                cod = Ctl(pantalla, "txtCodigo").EditValue
+                Ctl(pantalla, "btnGrabar").PerformClick()
+                Assert.NotEqual("1", pantalla.Tag)
+            End Using
+            Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM producto WHERE codigo_producto = @c", "@c", cod)))
+        Finally
+            General.CredencialSistema = credencial
+            Ejecutar("DELETE FROM torberio_queue.dbo.QUEUE_MQ WHERE queue LIKE 'productos_up%' AND txt LIKE @t", "@t", "%""Codigo_Producto"":""" & cod & """%")
+            Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", "@c", If(cod, ""))
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", If(cod, ""))
+        End Try
+    End Sub
+
+    ''' <summary>Under COMERCIAL_CAHEZAS2 a category 1 product's code is its sub-line's number and a sequence: a second new product
+    ''' of the sub-line gets the next code and saves (the lookup compared 5 characters with the 2-digit prefix, so it got the first one's
+    ''' code again and was refused as existing).</summary>
+    <Fact>
+    Public Sub ManProductoEditDaElCodigoSiguienteAlSegundoProductoDeLaSublineaEnCahezas2()
+        Dim credencial = General.CredencialSistema, codigos As New List(Of String)
+        Try
+            General.CredencialSistema = General.eCredencial.COMERCIAL_CAHEZAS2
+            For Each nombre In {"PRUEBA UNO", "PRUEBA DOS"}
+                Using pantalla As New Man_Producto_Edit
+                    pantalla.Id_Registro = ""
+                    pantalla.Show()
+                    Ctl(pantalla, "txtNombreProducto").EditValue = nombre
+                    Ctl(pantalla, "cbUnidadMedida").EditValue = "01"
+                    Ctl(pantalla, "cbCategoria").EditValue = 1
+                    Ctl(pantalla, "cbLinea").EditValue = 2
+                    Ctl(pantalla, "cbSubLinea").EditValue = 1
+                    Ctl(pantalla, "cbTipoProducto").EditValue = 1
+                    codigos.Add(Ctl(pantalla, "txtCodigo").EditValue)
+                    Ctl(pantalla, "btnGrabar").PerformClick()
+                    Assert.Equal("1", pantalla.Tag)
+                End Using
+            Next
+            Assert.Equal(Left(codigos(0), 2) & (CInt(Right(codigos(0), 3)) + 1).ToString("000"), codigos(1))
+        Finally
+            General.CredencialSistema = credencial
+            For Each cod In codigos
+                Ejecutar("DELETE FROM torberio_queue.dbo.QUEUE_MQ WHERE queue LIKE 'productos_up%' AND txt LIKE @t", "@t", "%""Codigo_Producto"":""" & cod & """%")
+                Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", "@c", If(cod, ""))
+                Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", If(cod, ""))
+            Next
+        End Try
+    End Sub
+
     ''' <summary>The line the quick sale (93, from the menu) makes of the product found by its code.</summary>
     Private Shared Function LineaDeVentaRapida(cod As String) As DataRow
         Using principal As New Principal
