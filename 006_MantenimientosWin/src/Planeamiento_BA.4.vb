@@ -35,9 +35,11 @@ Partial Public Class Planeamiento_BA
                 AlertControl1.Show(Me, "Actualizacion de Registro", "Los cambios se guardaron Satisfactoriamente", "Ok", My.Resources.ok)
             End If
         End If
-        ' Tag is set to 1 and the form closes whether or not the save returned True.
-        Tag = 1
-        Me.Close()
+        ' Tag is set to 1 and the form closes only when the save returned True.
+        If v Then
+            Tag = 1
+            Me.Close()
+        End If
     End Sub
     Sub editar()
         Dim v As Boolean
@@ -294,7 +296,7 @@ Partial Public Class Planeamiento_BA
         TBDetalle = DS.Tables(1)
         'aqui verifica si ya esa categoria subcategoria tiene detalle
         Dim existeBA = From dataRow In TBDetalle _
-                       Where dataRow.Item("subcategoria") = subcategoria _
+                       Where dataRow.Item("sublinea") = subcategoria _
                        And dataRow.Item("categoria") = categoria _
                        And dataRow.Item("linea") = linea _
                        And dataRow.Item("temporada") = temporada _
@@ -339,7 +341,6 @@ Partial Public Class Planeamiento_BA
 
         Dim Resultado1 = From dataRow In TBDetalle _
                Where dataRow.Item("categoria") = categoria _
-               And dataRow.Item("subcategoria") = subcategoria _
                 And dataRow.Item("sublinea") = subcategoria _
                Order By dataRow.Item("modelo") _
                Select dataRow
@@ -413,6 +414,7 @@ Partial Public Class Planeamiento_BA
                     nr("pvp_publico") = Decimal.Parse(pvp_publico)
                     nr("coleccion") = FrmProducto.coleccion
                     nr("codigo_padre") = dr("codigo_padre")
+                    nr("modelo") = modelo
                     nr("raya_print_solido") = "RAYA"
                     nr("descripcion") = dr("descripcion")
                     nr("material") = FrmProducto.material
