@@ -102,6 +102,9 @@ Partial Public Class Planeamiento_BA
 
 
                 Next
+                For resto As Integer = count + 1 To 7
+                    gvDetalle.SetFocusedRowCellValue("talla" & resto, 0)
+                Next
                 ' Split of a non-empty string always yields at least one part, so curva ends in a
                 ' dash here and is never empty.
                 curva = curva.Substring(0, curva.Length - 1)
@@ -165,7 +168,7 @@ Partial Public Class Planeamiento_BA
                 gvDetalle.SetFocusedRowCellValue("costo_unit_me_ajus", CDec(IIf(gvDetalle.GetFocusedRowCellValue("costo_unit_me_plan").ToString = "", 0, gvDetalle.GetFocusedRowCellValue("costo_unit_me_plan").ToString)))
             Else
                 gvDetalle.SetFocusedRowCellValue("costo_unit_local_ajus", CDec(IIf(gvDetalle.GetFocusedRowCellValue("costo_unit_me_neg").ToString = "", 0, gvDetalle.GetFocusedRowCellValue("costo_unit_me_neg").ToString)))
-                gvDetalle.SetFocusedRowCellValue("costo_unit_me_ajus", CDec(IIf(gvDetalle.GetFocusedRowCellValue("costo_unit_me_plan").ToString = "", 0, gvDetalle.GetFocusedRowCellValue("costo_unit_me_plan").ToString)))
+                gvDetalle.SetFocusedRowCellValue("costo_unit_me_ajus", CDec(IIf(gvDetalle.GetFocusedRowCellValue("costo_unit_me_neg").ToString = "", 0, gvDetalle.GetFocusedRowCellValue("costo_unit_me_neg").ToString)))
             End If
 
         End If
@@ -176,9 +179,6 @@ Partial Public Class Planeamiento_BA
                 ' give 0.528. pvp must be set and non-zero here, or the conversion or the division
                 ' throws.
                 gvDetalle.SetFocusedRowCellValue("porcentaje_imu", 1 - (((CDec(gvDetalle.GetFocusedRowCellValue("costo_unit_me_neg").ToString) * unidadEstadistica) / (CDec(gvDetalle.GetFocusedRowCellValue("pvp").ToString)))))
-                ' Uses porcentaje_prom as stored before the update below, not the value derived
-                ' from the new pvp.
-                gvDetalle.SetFocusedRowCellValue("porcentaje_gm_sb", 1 - (((CDec(gvDetalle.GetFocusedRowCellValue("costo_unit_me_neg").ToString) * unidadEstadistica) / (CDec(gvDetalle.GetFocusedRowCellValue("porcentaje_prom").ToString)))))
             End If
 
             If gvDetalle.GetFocusedRowCellValue("pvp").ToString <> "" Then
@@ -186,6 +186,10 @@ Partial Public Class Planeamiento_BA
                 ' sales remove tax: 100 × 50 units / 1.18 ≈ 4237.29.
                 gvDetalle.SetFocusedRowCellValue("porcentaje_prom", CDec(gvDetalle.GetFocusedRowCellValue("pvp").ToString) * (1 - CDec(IIf(gvDetalle.GetFocusedRowCellValue("porcentaje_dscto").ToString = "", 0, gvDetalle.GetFocusedRowCellValue("porcentaje_dscto").ToString))))
                 gvDetalle.SetFocusedRowCellValue("vta_retail", (CDec(gvDetalle.GetFocusedRowCellValue("pvp").ToString) * CDec(gvDetalle.GetFocusedRowCellValue("unds_totales").ToString)) / unidadEstadistica)
+                If gvDetalle.GetFocusedRowCellValue("costo_unit_me_neg").ToString <> "" Then
+                    ' Uses porcentaje_prom as just derived from the current pvp.
+                    gvDetalle.SetFocusedRowCellValue("porcentaje_gm_sb", 1 - (((CDec(gvDetalle.GetFocusedRowCellValue("costo_unit_me_neg").ToString) * unidadEstadistica) / (CDec(gvDetalle.GetFocusedRowCellValue("porcentaje_prom").ToString)))))
+                End If
             End If
 
             ' Runs even without pvp, so porcentaje_prom and unds_totales must already hold
@@ -337,7 +341,7 @@ Partial Public Class Planeamiento_BA
                 ' Set while writing the month so the idmes_activacion branch does not rebuild the
                 ' date from it.
                 cambioMes = "S"
-                gvDetalle.SetFocusedRowCellValue("idmes_activacion", MonthName)
+                gvDetalle.SetFocusedRowCellValue("idmes_activacion", mess)
                 cambioMes = ""
             End If
         End If
