@@ -615,7 +615,7 @@ Partial Class PlanListaRowData
         Me.GridColumn21.FieldName = "costo_fob_me_plan"
         Me.GridColumn21.Name = "GridColumn21"
         Me.GridColumn21.OptionsColumn.AllowEdit = False
-        Me.GridColumn21.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "venta_uniades", "Total Vta. Und.={0:#,0.00##}")})
+        Me.GridColumn21.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "costo_fob_me_plan", "Total Costo FOB={0:#,0.00##}")})
         Me.GridColumn21.Visible = True
         Me.GridColumn21.Width = 107
         '
@@ -627,7 +627,7 @@ Partial Class PlanListaRowData
         Me.GridColumn22.FieldName = "costo_unit_local_plan"
         Me.GridColumn22.Name = "GridColumn22"
         Me.GridColumn22.OptionsColumn.AllowEdit = False
-        Me.GridColumn22.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "venta_importe", "Total Vta. Importe={0:#,0.00##}")})
+        Me.GridColumn22.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "costo_unit_local_plan", "Total Costo Unit.={0:#,0.00##}")})
         Me.GridColumn22.Visible = True
         Me.GridColumn22.Width = 117
         '
@@ -718,7 +718,7 @@ Partial Class PlanListaRowData
         Me.GridColumn19.FieldName = "costo_unit_local_neg"
         Me.GridColumn19.Name = "GridColumn19"
         Me.GridColumn19.OptionsColumn.AllowEdit = False
-        Me.GridColumn19.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "compra", "Total Compra={0:#,0.00##}")})
+        Me.GridColumn19.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "costo_unit_local_neg", "Total Costo Unit.={0:#,0.00##}")})
         Me.GridColumn19.Visible = True
         Me.GridColumn19.Width = 114
         '
@@ -730,7 +730,7 @@ Partial Class PlanListaRowData
         Me.GridColumn20.FieldName = "costo_unit_me_neg"
         Me.GridColumn20.Name = "GridColumn20"
         Me.GridColumn20.OptionsColumn.AllowEdit = False
-        Me.GridColumn20.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "costo_unit", "Total Costo Unit.={0:#,0.00##}")})
+        Me.GridColumn20.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "costo_unit_me_neg", "Total Costo Unit.={0:#,0.00##}")})
         Me.GridColumn20.Visible = True
         Me.GridColumn20.Width = 123
         '

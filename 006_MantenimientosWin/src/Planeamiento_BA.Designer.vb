@@ -1118,7 +1118,7 @@ Partial Class Planeamiento_BA
         Me.GridColumn21.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.GridColumn21.FieldName = "costo_fob_me_plan"
         Me.GridColumn21.Name = "GridColumn21"
-        Me.GridColumn21.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "venta_uniades", "Total Vta. Und.={0:#,0.00##}")})
+        Me.GridColumn21.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "costo_fob_me_plan", "Total Costo FOB={0:#,0.00##}")})
         Me.GridColumn21.Visible = True
         Me.GridColumn21.Width = 107
         '
@@ -1129,7 +1129,7 @@ Partial Class Planeamiento_BA
         Me.GridColumn22.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.GridColumn22.FieldName = "costo_unit_local_plan"
         Me.GridColumn22.Name = "GridColumn22"
-        Me.GridColumn22.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "venta_importe", "Total Vta. Importe={0:#,0.00##}")})
+        Me.GridColumn22.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "costo_unit_local_plan", "Total Costo Unit.={0:#,0.00##}")})
         Me.GridColumn22.Visible = True
         Me.GridColumn22.Width = 108
         '
@@ -1161,7 +1161,7 @@ Partial Class Planeamiento_BA
         Me.GridColumn19.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.GridColumn19.FieldName = "costo_unit_local_neg"
         Me.GridColumn19.Name = "GridColumn19"
-        Me.GridColumn19.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "compra", "Total Compra={0:#,0.00##}")})
+        Me.GridColumn19.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "costo_unit_local_neg", "Total Costo Unit.={0:#,0.00##}")})
         Me.GridColumn19.Visible = True
         Me.GridColumn19.Width = 111
         '
@@ -1173,7 +1173,7 @@ Partial Class Planeamiento_BA
         Me.GridColumn20.FieldName = "costo_unit_me_neg"
         Me.GridColumn20.Name = "GridColumn20"
         Me.GridColumn20.OptionsColumn.AllowEdit = False
-        Me.GridColumn20.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "costo_unit", "Total Costo Unit.={0:#,0.00##}")})
+        Me.GridColumn20.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "costo_unit_me_neg", "Total Costo Unit.={0:#,0.00##}")})
         Me.GridColumn20.Visible = True
         Me.GridColumn20.Width = 112
         '
