@@ -5,6 +5,8 @@
 Public Class Plantilla_bandeja
     Dim TB As New DataTable
     Dim msg_error As String
+    Dim fechaInicio As Object
+    Dim fechaFin As Object
     Dim BL
     Public Sub inicio()
         ' The default range runs from the first of the current month to today. On the 15th that
@@ -93,6 +95,8 @@ Public Class Plantilla_bandeja
         bloqueaBotones(False)
         ' The buttons and filters are locked before starting, so they cannot start the worker
         ' again while it is busy.
+        fechaInicio = deFechaInicio.EditValue
+        fechaFin = deFechaFin.EditValue
         hiloDatos.RunWorkerAsync()
     End Sub
 
@@ -129,7 +133,7 @@ Public Class Plantilla_bandeja
         Try
             ' Runs on the worker thread, so it must not touch controls. The result and any error
             ' reach actualizar_fin through TB and msg_error.
-            TB = BL.traerTodos(Nothing, Nothing)
+            TB = BL.traerTodos(fechaInicio, fechaFin)
         Catch ex As Exception
             msg_error = ex.Message
         End Try
