@@ -93,7 +93,7 @@ Public Class PrepararDespachoEdit
                 For Each Dr As DataRow In filasD
                     ' An empty or zero quantity counts as 1 when the code is already in the list.
                     ' A new row keeps txtCantidad as entered.
-                    Dr.Item("cantidad") = Dr.Item("cantidad") + IIf(txtCantidad.EditValue = "" Or txtCantidad.EditValue = 0, 1, txtCantidad.EditValue)
+                    Dr.Item("cantidad") = Dr.Item("cantidad") + IIf(txtCantidad.EditValue = "" OrElse txtCantidad.EditValue = 0, 1, txtCantidad.EditValue)
                 Next
                 TB.AcceptChanges()
             Else
@@ -319,20 +319,25 @@ Public Class PrepararDespachoEdit
 
                 ' New engines are created on every check, and the old ones are disposed on
                 ' uncheck.
-                engSR = New System.Speech.Recognition.SpeechRecognizer
                 engSS = New System.Speech.Synthesis.SpeechSynthesizer
+                engSR = New System.Speech.Recognition.SpeechRecognizer
 
             Else
-                engSR.Dispose()
+                If engSR IsNot Nothing Then engSR.Dispose()
                 engSS.Dispose()
 
                 rgTipoReproduccion.Enabled = False
                 txtVelocidad.Enabled = False
             End If
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
 
+    End Sub
+
+    Private Sub PrepararDespachoEdit_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If engSR IsNot Nothing Then engSR.Dispose()
+        If engSS IsNot Nothing Then engSS.Dispose()
     End Sub
 
     Private Sub cboProducto_Load(sender As System.Object, e As System.EventArgs) Handles cboProducto.Load
