@@ -20,9 +20,9 @@ Public Class PresupuestadoEjecutado
 
     Public Sub exportar()
 
-        ' GetTempFileName creates an empty temp file; the export goes to a second path built by
-        ' appending the suffix to that name.
-        Dim strArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Presupuestado_vs_Ejecutado.xls"
+        ' The export goes to a path in the temp directory built from a random name plus the suffix;
+        ' no file is created before the export.
+        Dim strArchivo As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_Presupuestado_vs_Ejecutado.xls"
         gvPrincipal.ExportToXls(strArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(strArchivo) 'Abrimos el archivo temporal.

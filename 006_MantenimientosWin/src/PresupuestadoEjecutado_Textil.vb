@@ -14,9 +14,9 @@ Public Class PresupuestadoEjecutado_Textil
     End Sub
     Public Sub exportar()
         Dim strFile As String
-        ' GetTempFileName creates an empty .tmp file. The appended suffix gives a separate .xls
-        ' name beside it.
-        strFile = My.Computer.FileSystem.GetTempFileName.ToString & "_Presupuestado_vs_Ejecutado.xls"
+        ' The export goes to a path in the temp directory built from a random name plus the suffix;
+        ' no file is created before the export.
+        strFile = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_Presupuestado_vs_Ejecutado.xls"
         gvPrincipal.ExportToXls(strFile)
 
 
