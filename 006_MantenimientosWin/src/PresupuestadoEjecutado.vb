@@ -88,7 +88,7 @@ Public Class PresupuestadoEjecutado
 
         ' On failure the grid keeps the previous data because the exit comes before rebinding.
         If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
+            AlertControl1.Show(Me, "Error", msg_error, "error", My.Resources.problema)
             msg_error = ""
             Exit Sub
         End If

@@ -82,7 +82,7 @@ Public Class PresupuestadoEjecutado_Textil
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         ' On error the grid keeps its earlier data source.
         If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
+            AlertControl1.Show(Me, "Error", msg_error, "error", My.Resources.problema)
             msg_error = ""
             Exit Sub
         Else
