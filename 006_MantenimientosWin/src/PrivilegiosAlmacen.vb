@@ -41,6 +41,9 @@ Public Class PrivilegiosAlmacen
         CargarDatos_Inicio()
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing OrElse BackgroundWorker1.CancellationPending Then
+            Exit Sub
+        End If
         CargarDatos_Fin()
     End Sub
 
@@ -61,9 +64,11 @@ Public Class PrivilegiosAlmacen
     End Sub
     Public Sub Exportar()
         If gcPrivilegios.Visible Then
-            ' GetTempFileName creates an empty file. The suffix gives a second name ending in
-            ' .xls, so the file opens by its extension.
-            Dim path As String = My.Computer.FileSystem.GetTempFileName.ToString() + "_PrivilegiosAlmscenes.xls"
+            ' GetTempFileName creates an empty file, removed once its name is taken. The suffix
+            ' gives a second name ending in .xls, so the file opens by its extension.
+            Dim tempFile As String = My.Computer.FileSystem.GetTempFileName.ToString()
+            My.Computer.FileSystem.DeleteFile(tempFile)
+            Dim path As String = tempFile + "_PrivilegiosAlmscenes.xls"
             gvPrivilegios.ExportToXls(path)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Process.Start(path)
