@@ -78,9 +78,9 @@ Partial Public Class ProductoBA
 
             txtCurva.EditValue = drowEdit("curva").ToString
 
-            cbCanal.EditValue = IIf(drowEdit("idcanal").ToString = "", 0, Integer.Parse(drowEdit("idcanal")))
+            cbCanal.EditValue = If(drowEdit("idcanal").ToString = "", 0, Integer.Parse(drowEdit("idcanal").ToString))
 
-            cbCanal.SetEditValue(IIf(drowEdit("idcanal").ToString = "", 0, Integer.Parse(drowEdit("idcanal"))))
+            cbCanal.SetEditValue(If(drowEdit("idcanal").ToString = "", 0, Integer.Parse(drowEdit("idcanal").ToString)))
 
 
             'Cuando seleccionan inicio a 1 se desencadena varios procesos qeu llaman a datos que no se consideran en plan
