@@ -219,11 +219,10 @@ Partial Public Class ProductoBA
                 Next
             End If
 
-            ' Rows of the same style are found by the old name when the name is unchanged and by
-            ' the new name otherwise; line is matched by its original value. A name containing a
-            ' single quote makes the filter invalid and throws.
+            ' Rows of the same style are found by the original name; line is matched by its
+            ' original value. Single quotes in the name are doubled inside the filter.
             If EstiloOriginal = txtNombreProducto.EditValue Then
-                For Each itemCodigo As DataRow In TBCodigos.Select("idtemporada=" & cboTemporada.Codigo & " and idcategoria=" & cbCategoria.EditValue & " and idlinea=" & LineaOriginal & " and nombre_estilo='" & EstiloOriginal & "'")
+                For Each itemCodigo As DataRow In TBCodigos.Select("idtemporada=" & cboTemporada.Codigo & " and idcategoria=" & cbCategoria.EditValue & " and idlinea=" & LineaOriginal & " and nombre_estilo='" & (EstiloOriginal & "").Replace("'", "''") & "'")
 
                     ' When the parent already ends with the sequence it is kept, otherwise the
                     ' sequence is added, e.g. "AB1002" with "002" stays "AB1002". A parent shorter
@@ -254,7 +253,7 @@ Partial Public Class ProductoBA
                 Next
 
             Else
-                For Each itemCodigo As DataRow In TBCodigos.Select("idtemporada=" & cboTemporada.Codigo & " and idcategoria=" & cbCategoria.EditValue & " and idlinea=" & LineaOriginal & " and nombre_estilo='" & txtNombreProducto.EditValue & "'")
+                For Each itemCodigo As DataRow In TBCodigos.Select("idtemporada=" & cboTemporada.Codigo & " and idcategoria=" & cbCategoria.EditValue & " and idlinea=" & LineaOriginal & " and nombre_estilo='" & (EstiloOriginal & "").Replace("'", "''") & "'")
 
                     itemCodigo("codigo_padre") = IIf(txtPadre.EditValue.ToString.Substring(txtPadre.EditValue.ToString.Length - 3, 3) = txtSecuencia.EditValue, txtPadre.EditValue, txtPadre.EditValue & txtSecuencia.EditValue)
 
