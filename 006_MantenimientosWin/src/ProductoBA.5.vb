@@ -10,7 +10,6 @@ Partial Public Class ProductoBA
             If drowEdit.Item("unds_totales").ToString = "" Then 'campo nulo
                 drowEdit.Item("unds_totales") = 0
             End If
-            If CDec(drowEdit.Item("unds_totales")) = 0 Then
                 If txtCurva.EditValue <> "" Then
                     ' Drops each "-0" substring so zero quantities don't count as sizes, e.g.
                     ' "2-0-4" becomes "2-4". A leading "0-" stays.
@@ -39,7 +38,6 @@ Partial Public Class ProductoBA
                         Next
                     End If
                 End If
-            End If
         End If
     End Sub
 End Class
