@@ -290,7 +290,7 @@ Partial Public Class ProductoEdit_Exit
         ' Iditem takes the code as text, and Val treats empty or non-numeric text as 0, meaning
         ' nothing selected.
         If Val(cboModelo.Codigo) = 0 Then
-            AlertControl1.Show(Me, "Denegado", "Debe seleccionar una Temporada.", "", My.Resources.problema)
+            AlertControl1.Show(Me, "Denegado", "Debe seleccionar un Modelo.", "", My.Resources.problema)
             cboModelo.Focus()
             Error_car = True
         Else
