@@ -17,7 +17,7 @@ Partial Public Class ProductoEdit_Exit
             If _Id_Registro = "" Then
                 Me.txtCodigo.EditValue = ""
                 Me.Secuencia_Producto = 0
-                If General.CredencialSistema = General.eCredencial.CONFECCIONES Or General.CredencialSistema = General.eCredencial.PRENDA_DE_VESTIR And General.CredencialSistema = 140 Then
+                If General.CredencialSistema = General.eCredencial.CONFECCIONES Or General.CredencialSistema = General.eCredencial.PRENDA_DE_VESTIR Or General.CredencialSistema = 140 Then
                     ' Index (0) expects one matching row in each table. An empty selection throws,
                     ' and the Catch below turns that into an alert.
                     Dim aTB_Categoria() As DataRow = Me.TB_Categoria.Select("idcategoria = " & Me.cbCategoria.EditValue)
@@ -167,7 +167,7 @@ Partial Public Class ProductoEdit_Exit
                 generico()
             End If
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 

@@ -275,11 +275,10 @@ Partial Public Class ProductoEdit_PT_talraDor
                 txtCodigo.EditValue = ""
                 Secuencia_Producto = 0
 
-                ' And binds tighter than Or in VB, so this branch runs for Textil, or for
-                ' TextilDemo only when the credential also equals 140. Codes here are a
+                ' This branch runs for Textil, TextilDemo and credential 140. Codes here are a
                 ' 2-character category, 3-character line and 3-character subline abbreviation
                 ' plus a 4-digit sequence, e.g. "AB" + "CDE" + "FGH" + 7 gives "ABCDEFGH0007".
-                If General.CredencialSistema = General.eCredencial.Textil Or General.CredencialSistema = General.eCredencial.TextilDemo And General.CredencialSistema = 140 Then
+                If General.CredencialSistema = General.eCredencial.Textil Or General.CredencialSistema = General.eCredencial.TextilDemo Or General.CredencialSistema = 140 Then
 
                     ' If no row matches, rowCat(0) throws and the Catch below shows the
                     ' support alert. The category id is compared unquoted, while line and
