@@ -261,7 +261,7 @@ Partial Public Class ProductoEdit_PT_Welribex
             If _Id_Registro = "" Then
                 txtPadre.EditValue = ""
                 Secuencia_Producto = 0
-                If General.CredencialSistema = 15 Or (General.CredencialSistema = 14 And General.CredencialSistema = 140) Then
+                If General.CredencialSistema = 15 Or (General.CredencialSistema = 14 Or General.CredencialSistema = 140) Then
                     Dim dr_Categoria = TB_Categoria.Select("idcategoria = " & cbCategoria.EditValue)
                     Dim dr_Linea = TB_Linea.Select("idlinea='" & cbLinea.EditValue & "'")
                     Dim dr_SubLinea = TB_SubLinea.Select("idsublinea='" & cbSubLinea.EditValue & "'")
@@ -326,7 +326,7 @@ Partial Public Class ProductoEdit_PT_Welribex
                 cboItemsCaracteristicas.Focus()
             End If
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 
