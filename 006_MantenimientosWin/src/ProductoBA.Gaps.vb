@@ -71,6 +71,8 @@ Partial Public Class ProductoBA
                 ' The season abbreviation comes first, then the brand and line abbreviations are
                 ' appended in that order.
                 codigo_generico = cboTemporada.Tabla.Rows(0)("abreviado")
+            Else
+                codigo_generico = ""
             End If
             If Val(Me.cbMarca.EditValue) > 0 Then
                 Dim Mar As DataRow() = TBMarcas.Select("codigo_marca='" & Me.cbMarca.EditValue & "'")

@@ -36,6 +36,7 @@ Partial Public Class ProductoEdit_PT_Welribex
         ' Runs only while no existing product is chosen, so a code loaded through cboProducto is
         ' never rebuilt from the fields.
         If cboProducto.Codigo = Nothing Then
+            codigo_generico = ""
             If Val(cbLinea.EditValue) > 0 Then
                 For Each Fila As DataRow In TB_Linea.Select("idlinea='" & cbLinea.EditValue & "'")
                     ' The line abbreviation starts the code; season, design code and brand are
