@@ -78,10 +78,12 @@ Partial Public Class ProductoEdit_PT_talraDor
         ' The product code is rebuilt only when category, line and sub-line all hold a value. And
         ' evaluates all three comparisons even after one of them is false.
         If (cbCategoria.EditValue <> Nothing) And (cbLinea.EditValue <> Nothing) And (cbSubLinea.EditValue <> Nothing) Then
-            ' A null sub-line abbreviation leaves the previous text in the box rather than
-            ' clearing it. The code is then rebuilt from that older value.
+            ' A null sub-line abbreviation clears the box rather than leaving the previous
+            ' text. The code is then rebuilt from the current value.
             If Not IsDBNull(cbSubLinea.GetColumnValue("abreviado")) Then
                 txtAbreviadoSublinea.EditValue = cbSubLinea.GetColumnValue("abreviado")
+            Else
+                txtAbreviadoSublinea.EditValue = String.Empty
             End If
             Cargar_Codigo()
         End If
