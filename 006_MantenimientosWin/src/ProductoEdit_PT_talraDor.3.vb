@@ -53,6 +53,7 @@ Partial Public Class ProductoEdit_PT_talraDor
                 chkPlanificacion.EditValue = BE.Flag_planificacion
                 chkMaquinaria.EditValue = BE.Flag_maquinaria
                 TBReceta = Producto_BL.traerReceta(Id_Registro)
+                gcReceta.DataSource = TBReceta
 
             End If
 
