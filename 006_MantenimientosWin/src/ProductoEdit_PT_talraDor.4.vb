@@ -59,15 +59,15 @@ Partial Public Class ProductoEdit_PT_talraDor
                 Next
                 ' Takes the last four characters of the stored code as the sequence, so
                 ' "CA105MV0012" gives 12. A code shorter than four characters makes Substring
-                ' throw, and the empty Catch then stops the load with only the earlier fields
-                ' filled.
+                ' throw, and the Catch then stops the load with only the earlier fields
+                ' filled and shows the error.
                 Secuencia_Producto = CInt(bePro.Codigo_Producto.Substring(bePro.Codigo_Producto.Length - 4, 4))
                 ' This rebuild also puts the line text into txtProducto, replacing the name loaded
                 ' from bePro.Producto.
                 generico()
             End If
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", ex.Message, "", My.Resources.problema)
         End Try
     End Sub
 
