@@ -59,6 +59,7 @@ Partial Public Class ProductoEdit_Exit
     End Sub
 
     Private Sub cboTemporada_Actualizado(ByVal Valor As String) Handles cboTemporada.Actualizado
+        If Val(cboTemporada.Codigo) = 0 Then Exit Sub
         If Me.cbCategoria.EditValue > 0 And Me.cbLinea.EditValue > 0 Then
             Me.txtAbreviadoTemporada.EditValue = cboTemporada.Tabla.Rows(0).Item("abreviado")
             ' Cargar_Codigo must run before generico, because generico reads Secuencia_Producto.

@@ -11,6 +11,7 @@ Partial Public Class ProductoEdit_PT_talraDor
     Private Sub cboTemporada_Actualizado(ByVal Valor As String) Handles cboTemporada.Actualizado
         ' The code is rebuilt only after a category and a line are chosen. The abbreviation is
         ' read from the first row of the finder's table.
+        If Val(cboTemporada.Codigo) = 0 Then Exit Sub
         If (cbCategoria.EditValue > 0) And (cbLinea.EditValue > 0) Then
             txtAbreviadoTemporada.EditValue = cboTemporada.Tabla.Rows(0)("abreviado")
             Cargar_Codigo()

@@ -242,6 +242,7 @@ Partial Public Class ProductoEdit_talraDor
     Private Sub cboTemporada_Actualizado(Valor As String) Handles cboTemporada.Actualizado
         ' Category and line must both be chosen first. The season abbreviation is read from the
         ' first row of the search table.
+        If Val(cboTemporada.Codigo) = 0 Then Exit Sub
         If cbCategoria.EditValue > 0 And cbLinea.EditValue > 0 Then
             txtAbreviadoTemporada.EditValue = cboTemporada.Tabla.Rows.Item(0).Item("abreviado")
             Cargar_Codigo()
