@@ -53,6 +53,7 @@ Partial Public Class ProductoEdit_talraDor
 
             End If
         Catch ex As Exception
+            AlertControl1.Show(Me, "Error", ex.Message, "", My.Resources.problema)
 
         End Try
     End Sub
