@@ -172,7 +172,7 @@ Partial Public Class ProductoBA
             If _Id_Registro = "" Then
                 txtPadre.EditValue = ""
                 Secuencia_Producto = 0
-                If General.CredencialSistema = General.eCredencial.FabricaHD Or (General.CredencialSistema = General.eCredencial.Bross_Lew And General.CredencialSistema = General.eCredencial.Bross_Damas) Then
+                If General.CredencialSistema = General.eCredencial.FabricaHD Or (General.CredencialSistema = General.eCredencial.Bross_Lew Or General.CredencialSistema = General.eCredencial.Bross_Damas) Then
                     ' This assumes the selected category, line and subline each match a row. An
                     ' empty Select makes Cat(0) throw, the handler below catches it, and txtPadre
                     ' stays "".

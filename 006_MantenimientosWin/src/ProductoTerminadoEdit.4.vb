@@ -27,7 +27,7 @@ Partial Public Class ProductoTerminadoEdit
             If _Id_Registro = "" Then
                 txtPadre.EditValue = ""
                 Secuencia_Producto = 0
-                If General.CredencialSistema = General.eCredencial.FabricaHD Or (General.CredencialSistema = General.eCredencial.Bross_Lew And General.CredencialSistema = General.eCredencial.Bross_Damas) Then
+                If General.CredencialSistema = General.eCredencial.FabricaHD Or (General.CredencialSistema = General.eCredencial.Bross_Lew Or General.CredencialSistema = General.eCredencial.Bross_Damas) Then
                     ' This assumes the selected category, line and subline each match a row. An
                     ' empty Select makes Cat(0) throw, the handler below catches it, and txtPadre
                     ' stays "".
@@ -103,7 +103,7 @@ Partial Public Class ProductoTerminadoEdit
                 cboItemsCaracteristicas.Focus()
             End If
         Catch ex As Exception
-
+            Me.AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
     Private Sub cboCaracteristicas_Actualizado(ByVal Valor As System.String) Handles cboCaracteristicas.Actualizado
@@ -167,6 +167,8 @@ Partial Public Class ProductoTerminadoEdit
                 ' The season abbreviation comes first, then the brand and line abbreviations are
                 ' appended in that order.
                 codigo_generico = cboTemporada.Tabla.Rows(0)("abreviado")
+            Else
+                codigo_generico = ""
             End If
             If Val(Me.cbMarca.EditValue) > 0 Then
                 Dim Mar As DataRow() = TBMarcas.Select("codigo_marca='" & Me.cbMarca.EditValue & "'")
