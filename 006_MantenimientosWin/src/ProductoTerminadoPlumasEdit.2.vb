@@ -192,6 +192,7 @@ Partial Public Class ProductoTerminadoPlumasEdit
             BE.IdAuditoria = IdAuditoria
             BE.Producto = Me.txtProducto.EditValue
             BE.Codigo_Producto = Me.txtCodigo.EditValue
+            BE.Secuencia_Producto = Secuencia_Producto
 
             ' An empty lookup becomes "" or 0 here. validar already rejects 0 for these fields, so
             ' this path matters only if validation changes.

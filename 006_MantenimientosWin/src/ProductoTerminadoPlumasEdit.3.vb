@@ -48,7 +48,7 @@ Partial Public Class ProductoTerminadoPlumasEdit
                     Secuencia_Producto = Producto_BL.Obtener_Codigo_Top("SUBSTRING(codigo_producto,1,len(codigo_producto)-3)='" & Replace(codigo_generico, "'", "''") & "'")
                     ' Appends the sequence to the code that generico already built, so generico
                     ' must run before this.
-                    txtCodigo.EditValue = txtCodigo.EditValue & Secuencia_Producto
+                    txtCodigo.EditValue = txtCodigo.EditValue & Secuencia_Producto.ToString("000")
                 Else
                     ' Codes hold the category in characters 1-2, the line in 3-5 and the sub-line
                     ' in 6-8. The sequence is counted within that prefix, and quotes are doubled
@@ -89,6 +89,7 @@ Partial Public Class ProductoTerminadoPlumasEdit
                 cboItemsCaracteristicas.Focus()
             End If
         Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 
@@ -121,6 +122,7 @@ Partial Public Class ProductoTerminadoPlumasEdit
 
         txtProducto.EditValue = cbSubLinea.Text
         txtCodigo.EditValue = txtAbreviadoSublinea.EditValue
+        codigo_generico = txtAbreviadoSublinea.EditValue & ""
 
         ' An unset lookup adds nothing to the code or the name.
         If cboTalla.Codigo <> Nothing Then
