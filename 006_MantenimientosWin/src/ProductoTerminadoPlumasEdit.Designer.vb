@@ -1127,7 +1127,7 @@ Partial Class ProductoTerminadoPlumasEdit
         Me.btnEliminaCaracteristica.Appearance.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.btnEliminaCaracteristica.Appearance.Options.UseFont = True
         Me.btnEliminaCaracteristica.Image = My.Resources.Resources.delete2
-        Me.btnEliminaCaracteristica.Location = New System.Drawing.Point(8, 405)
+        Me.btnEliminaCaracteristica.Location = New System.Drawing.Point(8, 258)
         Me.btnEliminaCaracteristica.LookAndFeel.UseDefaultLookAndFeel = False
         Me.btnEliminaCaracteristica.Name = "btnEliminaCaracteristica"
         Me.btnEliminaCaracteristica.Size = New System.Drawing.Size(107, 23)
@@ -1140,7 +1140,7 @@ Partial Class ProductoTerminadoPlumasEdit
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.MenuManager = Me.BarManager1
         Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.Size = New System.Drawing.Size(818, 229)
+        Me.GridControl1.Size = New System.Drawing.Size(818, 199)
         Me.GridControl1.TabIndex = 2
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
         '
