@@ -252,12 +252,12 @@ Partial Public Class Producto_PT_Edit_fenmedex
         End If
         If cboCoordinado.Codigo = Nothing Then
             AlertControl1.Show(Me, "Denegado", "Debe seleccionar un Coordinador.", "", My.Resources.problema)
-            cboTemporada.Focus()
+            cboCoordinado.Focus()
             a = True
         End If
         If cbMarca.EditValue = Nothing Then
             AlertControl1.Show(Me, "Denegado", "Debe elegir una Marca.", "", My.Resources.problema)
-            cboTemporada.Focus()
+            cbMarca.Focus()
             a = True
         End If
         If cbCategoria.EditValue = Nothing Then
