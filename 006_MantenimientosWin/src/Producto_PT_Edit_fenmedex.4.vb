@@ -3,6 +3,7 @@ Partial Public Class Producto_PT_Edit_fenmedex
 
     Sub eliminarPrecio()
         Dim r As DataRow
+        If gvPrecios.GetFocusedDataRow Is Nothing Then Exit Sub
         ' Select returns a separate row array, so removing rows inside this loop does not break
         ' the enumeration.
         For Each r In TBListaPrecios.Select("idlista=" & gvPrecios.GetFocusedDataRow!idlista & " and idprecio=" & gvPrecios.GetFocusedDataRow!idprecio)
