@@ -1390,7 +1390,7 @@ Partial Class Producto_PT_Edit_fenmedex
         Me.btnEliminaCaracteristica.Appearance.Font = New System.Drawing.Font("Arial", 9.0!)
         Me.btnEliminaCaracteristica.Appearance.Options.UseFont = True
         Me.btnEliminaCaracteristica.Image = My.Resources.Resources.delete2
-        Me.btnEliminaCaracteristica.Location = New System.Drawing.Point(8, 405)
+        Me.btnEliminaCaracteristica.Location = New System.Drawing.Point(8, 229)
         Me.btnEliminaCaracteristica.LookAndFeel.UseDefaultLookAndFeel = False
         Me.btnEliminaCaracteristica.Name = "btnEliminaCaracteristica"
         Me.btnEliminaCaracteristica.Size = New System.Drawing.Size(107, 23)
@@ -1403,7 +1403,7 @@ Partial Class Producto_PT_Edit_fenmedex
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.MenuManager = Me.BarManager1
         Me.GridControl1.Name = "GridControl1"
-        Me.GridControl1.Size = New System.Drawing.Size(937, 346)
+        Me.GridControl1.Size = New System.Drawing.Size(937, 170)
         Me.GridControl1.TabIndex = 2
         Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
         '
