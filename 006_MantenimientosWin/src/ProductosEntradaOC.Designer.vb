@@ -298,7 +298,7 @@ Partial Class ProductosEntradaOC
         Me.GridColumn2.Caption = "Por Recepcionar"
         Me.GridColumn2.FieldName = "porRecepcionar"
         Me.GridColumn2.Name = "GridColumn2"
-        Me.GridColumn2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "POR_RECEPCIONAR", "{0: #,#.00}")})
+        Me.GridColumn2.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "porRecepcionar", "{0: #,#.00}")})
         Me.GridColumn2.Visible = True
         Me.GridColumn2.VisibleIndex = 3
         Me.GridColumn2.Width = 162
