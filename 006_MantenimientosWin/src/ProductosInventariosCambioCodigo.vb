@@ -99,7 +99,7 @@ Public Class ProductosInventariosCambioCodigo
             Exit Sub
         End If
 
-        If Not IsNumeric(txtCantidad.EditValue) Then
+        If Not IsNumeric(txtCantidad.EditValue) OrElse CDec(txtCantidad.EditValue) = 0 Then
             AlertControl1.Show(Me, "Denegado", "Debe ingresar una cantidad valida.", "", My.Resources.problema)
             txtCantidad.Focus()
             Exit Sub
@@ -132,8 +132,8 @@ Public Class ProductosInventariosCambioCodigo
         ' TipoCambio converts the foreign currency amount. Example: cost 2.50 × quantity 4 =
         ' 10.00, and with TipoCambio 3.70 this gives 2.70. A TipoCambio of zero throws here.
         Fila("costo_movimientod") = (costo_actual * txtCantidad.EditValue) / Me.TipoCambio
-        ' This always equals costo_actual. A quantity of zero passes IsNumeric and makes this
-        ' division throw.
+        ' This always equals costo_actual. A quantity of zero is rejected by the quantity check
+        ' above.
         Fila("precio_unitario") = (costo_actual * txtCantidad.EditValue) / txtCantidad.EditValue
         Partida = ""
         frente = 0
