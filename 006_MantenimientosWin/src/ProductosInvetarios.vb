@@ -13,6 +13,7 @@ Public Class ProductosInvetarios
     Dim TB As New DataTable
     Dim TBExcel As New DataTable
     Dim TBStock As New DataTable
+    Dim TBNuevo As DataTable
     Dim Codigo_Categoria As String
     Dim Codigo_Linea As String
     Dim Filtro As String
@@ -507,10 +508,10 @@ Public Class ProductosInvetarios
                 filtro_general += " and a.codigo_estado='01' and isnull(a.flag_padre,'N')='" + flag_padre + "' "
             End If
             ' The stock-only setting is passed only for exits. Entries always get "N".
-            TB = TelviZo.BusinessLogic.Producto_BL.Listar_Todos2(Filtro, TipoBusqueda, Codigo_Categoria, Codigo_Linea, filtro_general, IdProveedor, Idalmacen, IIf(Entrada_salida = "S", ConfigurationManager.AppSettings("flag_items_con_stock"), "N"))
+            TBNuevo = TelviZo.BusinessLogic.Producto_BL.Listar_Todos2(Filtro, TipoBusqueda, Codigo_Categoria, Codigo_Linea, filtro_general, IdProveedor, Idalmacen, IIf(Entrada_salida = "S", ConfigurationManager.AppSettings("flag_items_con_stock"), "N"))
             ' Empty idempresa column for the company lookup editor in colEmpresa.
-            TB.Columns.Add("idempresa", GetType(System.Int32))
-            TB.AcceptChanges()
+            TBNuevo.Columns.Add("idempresa", GetType(System.Int32))
+            TBNuevo.AcceptChanges()
 
         Catch ex As Exception
             Msje_Error = ex.Message
@@ -527,6 +528,8 @@ Public Class ProductosInvetarios
             Exit Sub
         End If
 
+        TB = TBNuevo
+
         ' Module 28 replaces stock_fecha with the current kardex stock of Idalmacen before
         ' binding. A product with no kardex row keeps the value from the product list.
         If IdModulo = 28 Then
@@ -541,7 +544,7 @@ Public Class ProductosInvetarios
                 ' and ticks the row. When a code appears twice in the sheet, the last row wins.
                 ' Sheet codes with no product in the result are ignored.
                 For Each fila As DataRow In TB.Rows
-                    For Each row_excel As DataRow In TBExcel.Select("codigo_producto='" & fila("codigo_producto") & "'")
+                    For Each row_excel As DataRow In TBExcel.Select("codigo_producto='" & Replace(fila("codigo_producto").ToString(), "'", "''") & "'")
                         fila("cantidad") = row_excel("cantidad")
                         fila("importe") = row_excel("precio_unitario")
                         fila("porc_descuento") = row_excel("porc_descuento")
@@ -571,7 +574,7 @@ Public Class ProductosInvetarios
 
         For Each code As Object In TB.Rows
 
-            For Each row As DataRow In TBStock.Select("codigo_producto='" & code("codigo_producto") & "'")
+            For Each row As DataRow In TBStock.Select("codigo_producto='" & Replace(code("codigo_producto").ToString(), "'", "''") & "'")
                 code("stock_fecha") = row("cantidad")
             Next
 
@@ -837,10 +840,12 @@ Public Class ProductosInvetarios
             For Each fila As DataRow In TBExcel.Rows
                 ' Each code becomes a quoted SQL literal with single quotes doubled. Example:
                 ' codes A1 and O'B give 'A1','O''B' once the trailing comma is cut. A sheet with
-                ' no rows leaves the string empty, and Substring(0, -1) then raises
-                ' ArgumentOutOfRangeException, which nothing here catches.
+                ' no rows leaves the string empty, and the import then stops without a search.
                 filtroCodigos += "'" & Replace(fila("codigo_producto").ToString(), "'", "''") & "',"
             Next
+            If filtroCodigos = "" Then
+                Exit Sub
+            End If
             filtroCodigos = filtroCodigos.Substring(0, filtroCodigos.Length - 1)
             filtro_general = "a.codigo_producto in (" & filtroCodigos & ")"
             Actualizar()
