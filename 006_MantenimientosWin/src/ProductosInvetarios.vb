@@ -827,6 +827,10 @@ Public Class ProductosInvetarios
     End Sub
 
     Private Sub btnImportar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportar.ItemClick
+        If BackgroundWorker1.IsBusy Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", "error", My.Resources.problema)
+            Exit Sub
+        End If
         Dim form As New Importar_Excel
         form.Width = 620
         form.Height = 440

@@ -9,6 +9,7 @@ Imports TelviZo.BusinessLogic
 ''' </summary>
 Public Class ProductosListaPrecios
     Dim TB As New DataTable
+    Dim TBNuevo As DataTable
     Private _TBListaActual As New DataTable
     Dim Codigo_Categoria As String
     Dim Codigo_Linea As String
@@ -315,14 +316,14 @@ Public Class ProductosListaPrecios
                 filtroGeneral += " and a.codigo_estado='01' and a.FLAG_PADRE='S' "
             End If
 
-            TB = Producto_BL.Listar_Todos2(Filtro, TipoBusqueda, Codigo_Categoria, Codigo_Linea, filtroGeneral, IdProveedor, 0, "N")
+            TBNuevo = Producto_BL.Listar_Todos2(Filtro, TipoBusqueda, Codigo_Categoria, Codigo_Linea, filtroGeneral, IdProveedor, 0, "N")
 
             If Not IsNothing(TBExcel) Then
                 If TBExcel.Rows.Count > 0 Then
-                    For Each dr As DataRow In TB.Rows
+                    For Each dr As DataRow In TBNuevo.Rows
                         ' If a code appears more than once in the sheet, the last row wins.
                         ' Products not in the sheet keep their stored price.
-                        Dim ListaPrecios As DataRow() = TBExcel.Select("codigo_producto='" & dr("codigo_producto") & "'")
+                        Dim ListaPrecios As DataRow() = TBExcel.Select("codigo_producto='" & dr("codigo_producto").ToString().Replace("'", "''") & "'")
                         For I As Integer = 0 To ListaPrecios.Length - 1
                             Dim fila As DataRow = ListaPrecios(I)
                             dr("importe") = fila("precio_unitario")
@@ -334,7 +335,7 @@ Public Class ProductosListaPrecios
 
             ' Marks the loaded and overwritten values as unchanged, so they look like original
             ' data.
-            TB.AcceptChanges()
+            TBNuevo.AcceptChanges()
 
         Catch ex As Exception
             Msje_Error = ex.Message
@@ -350,13 +351,14 @@ Public Class ProductosListaPrecios
         If Msje_Error <> "" Then
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", Msje_Error, My.Resources.problema)
         Else
+            TB = TBNuevo
 
             If Not IsNothing(TBExcel) Then
                 If TBExcel.Rows.Count > 0 Then
                     ' Repeats the price copy on the UI thread and also ticks each matched row, so
                     ' imported products come back selected.
                     For Each dr As DataRow In TB.Rows
-                        Dim ListaPrecios As DataRow() = TBExcel.Select("codigo_producto='" & dr("codigo_producto") & "'")
+                        Dim ListaPrecios As DataRow() = TBExcel.Select("codigo_producto='" & dr("codigo_producto").ToString().Replace("'", "''") & "'")
                         For I As Integer = 0 To ListaPrecios.Length - 1
                             Dim fila As DataRow = ListaPrecios(I)
                             dr("importe") = fila("precio_unitario")
@@ -397,7 +399,7 @@ Public Class ProductosListaPrecios
                 ' import updates existing codes. The first product already in the list for this
                 ' price type rejects the whole save.
                 If TBListaActual.Rows.Count > 0 And contExcel = 0 Then
-                    Dim FilaActual As DataRow() = TBListaActual.Select("codigo_producto='" & dr("codigo_producto") & "' and idprecio=" & cboTipoPrecio.Codigo & "")
+                    Dim FilaActual As DataRow() = TBListaActual.Select("codigo_producto='" & dr("codigo_producto").ToString().Replace("'", "''") & "' and idprecio=" & cboTipoPrecio.Codigo & "")
                     For j As Integer = 0 To FilaActual.Length - 1
                         Dim dr2 As DataRow = FilaActual(j)
                         AlertControl1.Show(Me, "Denegado", "El código " & dr2("codigo_producto") & " ya se encuentra en la lista de precios.", "", My.Resources.problema)
@@ -489,6 +491,11 @@ Public Class ProductosListaPrecios
 
     Private Sub btnImportar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportar.ItemClick
 
+        If BackgroundWorker1.IsBusy Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", "error", My.Resources.problema)
+            Exit Sub
+        End If
+
         Dim f As New Mensaje_Confirmacion()
         f.Titulo = "Productos"
         f.Mensaje = "Si el Código de Producto ya existe en la Lista de Precios, se actualiza la información. Si no existe, el Código de Producto se agrega a la Lista de Precios ¿Desea actualizar?"
@@ -511,8 +518,8 @@ Public Class ProductosListaPrecios
                     codigo += "'" & fila("codigo_producto").ToString().Replace("'", "''") & "',"
                 Next
 
-                ' Drops the trailing comma. This needs at least one imported row; with none,
-                ' codigo is empty and Substring raises.
+                ' Drops the trailing comma. With no imported rows there is nothing to search.
+                If codigo = "" Then Exit Sub
                 codigo = codigo.Substring(0, codigo.Length - 1)
 
                 filtroGeneral = "a.codigo_producto in (" & codigo & ")"
