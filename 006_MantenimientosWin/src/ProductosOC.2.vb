@@ -161,7 +161,7 @@ Partial Public Class ProductosOC
                     Me.editor = False
             End Select
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", ex.Message, "", My.Resources.problema)
         End Try
     End Sub
     ''' <summary>
@@ -216,8 +216,8 @@ Partial Public Class ProductosOC
         Me.Close()
     End Sub
     ''' <summary>
-    ''' Checks write privilege only on the warehouse of the first checked row, because the loop
-    ''' leaves after one pass. Returns True when no row is checked.
+    ''' Checks write privilege on the warehouse of every checked row. Returns True when no row is
+    ''' checked.
     ''' </summary>
     Public Function ValidaPrivilegios() As Boolean
         Dim mitabla() As DataRow
@@ -227,7 +227,6 @@ Partial Public Class ProductosOC
                 AlertControl1.Show(Me, "Denegado", "No tiene privilegios para realizar esta operación", "", My.Resources.problema)
                 Return False
             End If
-            Exit For
         Next
         Return True
     End Function
