@@ -6,8 +6,8 @@ Partial Public Class ProductosOC
 
     'EVENTO CONFIRMAR LAS SELECCIONADAS
     Public Sub ingresoAlmacen()
-        ' Array_NewBE starts as an empty entity so the Catch can read its IdAuditoria even when
-        ' the failure happens before it is loaded from the saved entry.
+        ' Array_NewBE starts as an empty entity; the Catch loads it from the saved entry before
+        ' reading its IdAuditoria.
         Dim Array_NewBE As New Kardex_BE, IdRegistro As Integer
         IdRegistro = 0
         Dim Orden_BE As New Compra_Orden_BE
@@ -75,7 +75,7 @@ Partial Public Class ProductosOC
 
                 BE.Glosa = "INGRESO DESDE OC NRO " & gvCabecera.GetFocusedRowCellValue("documento")
                 BE.Fecha = frm.Fecha_ingreso()
-                BE.IdMovimiento = 0
+                BE.IdMovimiento = frm.idmovimiento()
             End If
 
             BE.Fecha_traslado = BE.Fecha
@@ -88,9 +88,9 @@ Partial Public Class ProductosOC
             If confirmar.Respuesta Then
                 Dim DetBE As New Kardex_BE.DetalleBE, ArrayDetBE As New List(Of Kardex_BE.DetalleBE), AlmCab As Integer = 0
 
-                ' The sell rate for currency "02" is taken at the current time, not at the entry
-                ' date. It converts costs in both directions below.
-                BE.Tipo_Cambio_Almacen = Tipo_Cambio_BL.Obtener_TC_Venta("02", Now)
+                ' The sell rate for currency "02" is taken at the entry date. It converts costs in
+                ' both directions below.
+                BE.Tipo_Cambio_Almacen = Tipo_Cambio_BL.Obtener_TC_Venta("02", BE.Fecha)
 
                 For Each fila1 As DataRow In TBDet.Select("ok='" & True & "'")
 
@@ -197,14 +197,19 @@ Partial Public Class ProductosOC
                                 End If
 
                                 ' Unit cost is the order price split over the presentation factor.
-                                ' For example, 24 / 12 = 2, and 2 * 41 gives a cost of 82. No
-                                ' currency conversion happens here, so both cost fields are equal.
+                                ' For example, 24 / 12 = 2, and 2 * 41 gives a cost of 82. The
+                                ' cost is then converted according to the detail currency.
                                 P_Normal = (fila3.Item("precio_unitario") / F_Envase)
 
                                 DetBE.Precio_Unitario = P_Normal
 
                                 DetBE.Costo_Movimiento = P_Normal * P_Envase
                                 DetBE.Costo_MovimientoD = P_Normal * P_Envase
+                                If fila3.Item("codigo_moneda") = "01" Then
+                                    DetBE.Costo_MovimientoD = P_Normal * P_Envase / BE.Tipo_Cambio_Almacen
+                                ElseIf fila3.Item("codigo_moneda") = "02" Then
+                                    DetBE.Costo_Movimiento = P_Normal * P_Envase * BE.Tipo_Cambio_Almacen
+                                End If
                             Else
                                 P_Envase = fila3.Item("recepcionar")
                                 If fila3.Item("incluye_impuesto") = "S" Then
@@ -336,10 +341,10 @@ Partial Public Class ProductosOC
                     If IdRegistro > 0 Then
                         Dim fila_ As DataRow
                         For Each fila_ In TBDet.Select("ok='" & True & "'")
-                            ' Every ticked row is recalculated, from the first day of the current
-                            ' month to now, whatever the entry date.
+                            ' Every ticked row is recalculated, from the first day of the entry
+                            ' month to now.
                             ConsultasStock_BL.Kardex_Producto_Recalculo(fila_("codigo_producto"), fila_("idalmacen"), _
-                                             New Date(Now.Year, Now.Month, 1), _
+                                             New Date(BE.Fecha.Year, BE.Fecha.Month, 1), _
                                              Now)
                         Next
 
@@ -396,9 +401,10 @@ Partial Public Class ProductosOC
                 Next
 
                 actualizar()
-                ' RunWorkerAsync throws if the worker is still busy, and that exception reaches
-                ' the Catch after the entry was saved.
-                BackgroundWorker1.RunWorkerAsync()
+                ' The worker is started only when it is not still busy from a previous pass.
+                If Not BackgroundWorker1.IsBusy Then
+                    BackgroundWorker1.RunWorkerAsync()
+                End If
 
             End If
 
@@ -406,6 +412,7 @@ Partial Public Class ProductosOC
             ' A failure after saving, including in the voucher, the stock recalculation, the order
             ' update, the refresh or the worker start, annuls the new entry.
             If IdRegistro > 0 Then
+                Array_NewBE = Kardex_BL.Obtener_Cabecera(IdRegistro)
                 Kardex_BL.Anula(IdRegistro, Array_NewBE.IdAuditoria, Array_NewBE.Codigo_Documento, 0, 0)
             End If
             ' BE is Nothing after a completed pass, hence the check.

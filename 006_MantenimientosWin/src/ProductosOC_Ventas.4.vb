@@ -78,9 +78,8 @@ Partial Public Class ProductosOC_Ventas
                 Dim bea As Kardex_BE.DetalleBE = New Kardex_BE.DetalleBE
                 Dim lda As List(Of Kardex_BE.DetalleBE) = New List(Of Kardex_BE.DetalleBE)
                 Dim almacen As Integer = 0
-                ' The rate for currency "02" is taken for the current moment, not for the entry
-                ' date chosen in the dialog.
-                BE.Tipo_Cambio_Almacen = Tipo_Cambio_BL.Obtener_TC_Venta("02", Now)
+                ' The rate for currency "02" is taken at the entry date chosen in the dialog.
+                BE.Tipo_Cambio_Almacen = Tipo_Cambio_BL.Obtener_TC_Venta("02", BE.Fecha)
                 ' The guard on almacen lets the inner body run once per warehouse, and the Exit
                 ' For below ends the outer loop after one pass, so only the warehouse of the first
                 ' checked line is recorded per run.
@@ -166,6 +165,11 @@ Partial Public Class ProductosOC_Ventas
                                 bea.Precio_Unitario = PrecioUnitarioRecep
                                 bea.Costo_Movimiento = PrecioUnitarioRecep * PresentacionData
                                 bea.Costo_MovimientoD = PrecioUnitarioRecep * PresentacionData
+                                If fild.Item("codigo_moneda") = "01" Then
+                                    bea.Costo_MovimientoD = PrecioUnitarioRecep * PresentacionData / BE.Tipo_Cambio_Almacen
+                                ElseIf fild.Item("codigo_moneda") = "02" Then
+                                    bea.Costo_Movimiento = PrecioUnitarioRecep * PresentacionData * BE.Tipo_Cambio_Almacen
+                                End If
                             Else
                                 PresentacionData = fild.Item("recepcionar")
                                 If fild.Item("incluye_impuesto") = "S" Then
@@ -296,8 +300,8 @@ Partial Public Class ProductosOC_Ventas
                             Dim CodigoProducto As String = fila.Item("codigo_producto")
                             Dim cAlmacen As String = fila.Item("idalmacen")
                             ' Stock is recalculated for every checked line from the first day of
-                            ' the current month up to now.
-                            ConsultasStock_BL.Kardex_Producto_Recalculo(CodigoProducto, cAlmacen, New DateTime(Now.Year, Now.Month, 1), Now)
+                            ' the entry month up to now.
+                            ConsultasStock_BL.Kardex_Producto_Recalculo(CodigoProducto, cAlmacen, New DateTime(BE.Fecha.Year, BE.Fecha.Month, 1), Now)
                         Next
                         AlertControl1.Show(Me, "Exito", "Se realizaron los ingreso en el almacén." & fil.Item("abreviado"), "", My.Resources.accept)
                         ' The offer to open the entry appears only when the order update succeeds.
@@ -333,8 +337,10 @@ Partial Public Class ProductosOC_Ventas
                 Next
 
                 ' This is reached only after the user confirms the entry and no check above
-                ' returned early.
-                BackgroundWorker1.RunWorkerAsync()
+                ' returned early. The worker is started only when it is not still busy.
+                If Not BackgroundWorker1.IsBusy Then
+                    BackgroundWorker1.RunWorkerAsync()
+                End If
             End If
             Return
 
