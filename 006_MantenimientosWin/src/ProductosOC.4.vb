@@ -80,7 +80,7 @@ Partial Public Class ProductosOC
 
         ' The checks below do not exit early, so one row can raise more than one alert. Each
         ' failing check cancels the editor and clears the flag.
-        If Math.Abs(gvDetalle.GetFocusedRowCellValue("porRecepcionar")) < 0 _
+        If gvDetalle.GetFocusedRowCellValue("porRecepcionar") < 0 _
         Or Val(gvDetalle.GetFocusedRowCellValue("porRecepcionarBotellas")) < 0 _
         Or _cantPoleada = gvDetalle.GetFocusedRowCellValue("cantidad_atendida") Then
             e.Cancel = True
