@@ -44,7 +44,7 @@ Partial Public Class ProductosOC_Ventas
                     row("cajas") = 0
                     row("botellas") = 0
                     TBPresentaciones = Unidad_Medida_BL.ListaDetalles(row("codigo_unimed"))
-                    Dim porRecepcionarBotellas As Decimal
+                    Dim porRecepcionarBotellas As Decimal = 0
                     If TBPresentaciones.Rows.Count > 0 Then
                         For Each p As DataRow In TBPresentaciones.Rows
 
@@ -80,9 +80,9 @@ Partial Public Class ProductosOC_Ventas
                                     ' converted values are only written back after this loop ends.
                                     ' With cantidad 30 and a factor of 12: 2.5 is truncated to 2
                                     ' boxes, and 30 Mod 12 leaves 6 loose bottles.
-                                    cantidadOc += row("cantidad") / p("factor_alm_multiplica_por")
-                                    atendido += row("cantidad_atendida") / p("factor_alm_multiplica_por")
-                                    porRecepcionar += row("porRecepcionar") / p("factor_alm_multiplica_por")
+                                    cantidadOc = row("cantidad") / p("factor_alm_multiplica_por")
+                                    atendido = row("cantidad_atendida") / p("factor_alm_multiplica_por")
+                                    porRecepcionar = row("porRecepcionar") / p("factor_alm_multiplica_por")
                                     botellasoc = row("cantidad") Mod p("factor_alm_multiplica_por")
                                     atendidoBotellas = row("cantidad_atendida") Mod p("factor_alm_multiplica_por")
                                     porRecepcionarBotellas = row("porRecepcionar") Mod p("factor_alm_multiplica_por")
