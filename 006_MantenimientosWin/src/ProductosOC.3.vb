@@ -189,8 +189,7 @@ Partial Public Class ProductosOC
                                             ' boxes at a factor of 12 gives P_Envase = 41.
                                             P_Envase += Format((fila3.Item("recepcionar") * Fila("factor_alm_multiplica_por")), 0)
                                             ' F_Envase keeps the factor of the last non-default
-                                            ' presentation and must be nonzero for the division
-                                            ' below.
+                                            ' presentation; with none, the division below takes 1.
                                             F_Envase = Fila("factor_alm_multiplica_por")
                                         End If
                                     Next
@@ -199,6 +198,9 @@ Partial Public Class ProductosOC
                                 ' Unit cost is the order price split over the presentation factor.
                                 ' For example, 24 / 12 = 2, and 2 * 41 gives a cost of 82. The
                                 ' cost is then converted according to the detail currency.
+                                If F_Envase = 0 Then
+                                    F_Envase = 1
+                                End If
                                 P_Normal = (fila3.Item("precio_unitario") / F_Envase)
 
                                 DetBE.Precio_Unitario = P_Normal
@@ -369,7 +371,7 @@ Partial Public Class ProductosOC
 
                                     Dim frm_ As New ParteEditMovInternos
                                     frm_.IdRegistro = IdRegistro
-                                    frm_.Codigo_Documento = "007"
+                                    frm_.Codigo_Documento = BE.Codigo_Documento
                                     frm_.Tag = "PARTE-ENTRADA-" & nr3
                                     frm_.MdiParent = Me.MdiParent
                                     frm_.Show()
@@ -377,7 +379,7 @@ Partial Public Class ProductosOC
 
                                     Dim frm_ As New ParteEdit
                                     frm_.IdRegistro = IdRegistro
-                                    frm_.Codigo_Documento = "007"
+                                    frm_.Codigo_Documento = BE.Codigo_Documento
                                     frm_.Tag = "PARTE-ENTRADA-" & nr3
                                     frm_.MdiParent = Me.MdiParent
                                     frm_.Show()

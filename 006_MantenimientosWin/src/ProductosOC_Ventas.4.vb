@@ -161,6 +161,9 @@ Partial Public Class ProductosOC_Ventas
                                 ' The box price is split using the factor of the last non-default
                                 ' presentation, e.g. price 120 with factor 12 gives 10 per unit; 5
                                 ' boxes plus 3 bottles give 63 units and a cost of 630.
+                                If FactorPrecioBot = 0 Then
+                                    FactorPrecioBot = 1
+                                End If
                                 PrecioUnitarioRecep = fild.Item("precio_unitario") / FactorPrecioBot
                                 bea.Precio_Unitario = PrecioUnitarioRecep
                                 bea.Costo_Movimiento = PrecioUnitarioRecep * PresentacionData
@@ -318,7 +321,7 @@ Partial Public Class ProductosOC_Ventas
 
                                 Dim f As ParteEdit = New ParteEdit()
                                 f.IdRegistro = (CodeError)
-                                f.Codigo_Documento = "007"
+                                f.Codigo_Documento = BE.Codigo_Documento
                                 f.Tag = "PARTE-ENTRADA-" & CadenaVoucher
                                 f.MdiParent = Me.MdiParent
                                 f.Show()
@@ -347,9 +350,10 @@ Partial Public Class ProductosOC_Ventas
         Catch ex As Exception
             ' An entry that was already saved is annulled when a later step fails.
             If CodeError > 0 Then
+                NExist = Kardex_BL.Obtener_Cabecera(CodeError)
                 Kardex_BL.Anula(CodeError, NExist.IdAuditoria, NExist.Codigo_Documento, 0, 0)
             End If
-            BE.IdAuditoria = 0
+            If Not IsNothing(BE) Then BE.IdAuditoria = 0
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
             Return
         End Try
