@@ -30,7 +30,7 @@ Partial Public Class ProductosOC_Ventas
         ' exactly cannot be edited.
         totalOC = (gvDetalle.GetFocusedRowCellValue("cantidad") + (gvDetalle.GetFocusedRowCellValue("cantidad") * gvDetalle.GetFocusedRowCellValue("tolerancia_ingreso")))
 
-        If Math.Abs(gvDetalle.GetFocusedRowCellValue("porRecepcionar")) < 0 Or (Val(gvDetalle.GetFocusedRowCellValue("porRecepcionarBotellas")) < 0) Or totalOC = gvDetalle.GetFocusedRowCellValue("cantidad_atendida") Then
+        If gvDetalle.GetFocusedRowCellValue("porRecepcionar") < 0 Or (Val(gvDetalle.GetFocusedRowCellValue("porRecepcionarBotellas")) < 0) Or totalOC = gvDetalle.GetFocusedRowCellValue("cantidad_atendida") Then
             e.Cancel = True
             editor = False
             AlertControl1.Show(Me, "Denegado", "No puede ingresar una cantidad mayor a lo comprado.", "", My.Resources.problema)
@@ -161,9 +161,10 @@ Partial Public Class ProductosOC_Ventas
             Me.gvDetalle.ExportToXls(archivo_temporal)
         ElseIf Me.gvDetalleH.IsFocusedView Then
             Me.gvDetalleH.ExportToXls(archivo_temporal)
+        Else
+            Me.gcDetalle.ExportToXls(archivo_temporal)
         End If
 
-        Me.gcDetalle.ExportToXls(archivo_temporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' The file opens in whatever program Windows associates with .xls.
         System.Diagnostics.Process.Start(archivo_temporal)
