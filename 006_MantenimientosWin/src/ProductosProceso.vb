@@ -6,7 +6,8 @@ Imports System.Math
 Imports System.IO.Compression
 ''' <summary>
 ''' Lists production orders in a date range. The list is loaded by hiloDatos and the selected
-''' order's products by hiloDetalle. Both workers report failures through msg_error.
+''' order's products by hiloDetalle. hiloDatos reports failures through msg_error and hiloDetalle
+''' through msg_error_detalle.
 ''' </summary>
 Public Class ProductosProceso
 
@@ -21,6 +22,7 @@ Public Class ProductosProceso
     ''' "".
     ''' </summary>
     Dim msg_error As String
+    Dim msg_error_detalle As String
 
     Public Sub inicio()
         ' The default range runs from the first day of the current month to today, e.g. 1 to 17
@@ -56,7 +58,7 @@ Public Class ProductosProceso
     End Sub
 
     Public Sub eliminar()
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("IDOT") <> Nothing Then
             Dim msg As New Mensaje_Confirmacion
             msg.Titulo = "Pregunta"
             msg.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
@@ -127,7 +129,7 @@ Public Class ProductosProceso
         Try
             ' Runs on the worker thread. Exceptions are caught into msg_error, so
             ' RunWorkerCompleted never sees e.Error. On failure, TB keeps the previous table.
-            TB = BLProduccion.traerTodos(deFechaInicio.EditValue, deFechaFin.EditValue)
+            TB = BLProduccion.traerTodos(fechaIni, fechaFin)
         Catch ex As Exception
             msg_error = ex.Message
         End Try
@@ -222,16 +224,16 @@ Public Class ProductosProceso
             ' disabled until traerDetalleFin.
             TBDet = BLProduccion.traerDetallePorID(gvPrincipal.GetFocusedRowCellValue("IDOT"))
         Catch ex As Exception
-            msg_error = ex.Message
+            msg_error_detalle = ex.Message
         End Try
     End Sub
 
     Public Sub traerDetalleFin()
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         gcPrincipal.Enabled = True
-        If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
-            msg_error = ""
+        If msg_error_detalle <> "" Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error_detalle, My.Resources.problema)
+            msg_error_detalle = ""
         Else
             gcDetalle.DataSource = TBDet
             gvDetalle.BestFitColumns()
