@@ -70,7 +70,7 @@ Public Class ProductosVendidos
             teHoraFin.Visible = True
 
             ' Starts the range one hour before now, for example 13 to 23 at 14:20.
-            teHoraIni.EditValue = Now.Hour - 1
+            teHoraIni.EditValue = Math.Max(Now.Hour - 1, 0)
             teHoraFin.EditValue = 23
         End If
     End Sub
@@ -97,7 +97,7 @@ Public Class ProductosVendidos
         Try
             deFechaInicio.EditValue = Now
             deFechaFin.EditValue = Now
-            teHoraIni.EditValue = Now.Hour - 1
+            teHoraIni.EditValue = Math.Max(Now.Hour - 1, 0)
             teHoraFin.EditValue = 23
 
             cbMarca.Properties.DataSource = Marca_BL.Lista_CB(False, True)
@@ -205,17 +205,18 @@ Public Class ProductosVendidos
     End Sub
 
     Private Sub btnBuscarF_Click(sender As Object, e As EventArgs) Handles btnBuscarF.Click
-        Buscar()
+        If Not BackgroundWorker1.IsBusy Then Buscar()
     End Sub
 
 
     Private Sub btnImprimir_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnImprimir.ItemClick
+        Dim sw As StreamWriter = Nothing
         Try
             Randomize()
             ' A random value in [0, 1) names the file; ruta_impresion_pos is joined with no
             ' separator.
             Dim filename As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim sw As StreamWriter = File.CreateText(filename)
+            sw = File.CreateText(filename)
             Dim cantCaracteres As Integer
             Dim cant_ancho_nombre_tienda As Integer
             Dim cant_ancho_linea_rotulo As Integer
@@ -226,12 +227,13 @@ Public Class ProductosVendidos
             Dim cant_ancho_stock As Integer
 
             Dim cant_ancho_hora As Integer
+            Dim razon_social As String = ConfigurationManager.AppSettings("razon_social_pos")
 
             ' Line widths in characters: 44 for electronic invoicing, 38 (store name 40) when that
             ' printer is also dot matrix, 40 otherwise.
             If ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") Then
                 If ConfigurationManager.AppSettings("idempresa") = 4 Then
-                    ConfigurationManager.AppSettings.Set("razon_social_pos", "COMERCIAL EJEMPLO")
+                    razon_social = "COMERCIAL EJEMPLO"
                 End If
                 cantCaracteres = 44
                 cant_ancho_nombre_tienda = cantCaracteres
@@ -268,7 +270,7 @@ Public Class ProductosVendidos
                 ' ESC @ is the ESC/POS printer reset, sent only when electronic invoicing is off.
                 sw.WriteLine(ChrW(27) & "@")
             End If
-            sw.WriteLine(Definiciones.Centrar_Impresion(ConfigurationManager.AppSettings("razon_social_pos"), cantCaracteres))
+            sw.WriteLine(Definiciones.Centrar_Impresion(razon_social, cantCaracteres))
             sw.WriteLine(Definiciones.Centrar_Impresion("RUC : " + ConfigurationManager.AppSettings("ruc_pos"), cantCaracteres))
             sw.WriteLine(Definiciones.Centrar_Impresion(ConfigurationManager.AppSettings("direccion_pos"), cantCaracteres))
             sw.WriteLine(Definiciones.Centrar_Impresion("TELF. : " + ConfigurationManager.AppSettings("telefono_pos"), cantCaracteres))
@@ -279,12 +281,12 @@ Public Class ProductosVendidos
             sw.WriteLine(StrDup(cantCaracteres, " "))
 
             If Not HoraFin Is Nothing Then
-                ' The first ten characters of the current culture's date-time text are taken as
-                ' the date; the header shows the dates of the last query, not the current pickers.
-                sw.WriteLine("Desde      :" + fechaIni.ToString.Substring(0, 10) + "   Hasta   :" + fechaFin.ToString.Substring(0, 10))
+                ' The current culture's short date text is printed as the date; the header shows
+                ' the dates of the last query, not the current pickers.
+                sw.WriteLine("Desde      :" + fechaIni.ToShortDateString() + "   Hasta   :" + fechaFin.ToShortDateString())
                 sw.WriteLine("Hora Inicio:" + HoraIni + ":00 H      Hora Fin:" + HoraFin + ":00 H")
             Else
-                sw.WriteLine("Desde : " + fechaIni.ToString.Substring(0, 10) + "        Hasta : " + fechaFin.ToString.Substring(0, 10))
+                sw.WriteLine("Desde : " + fechaIni.ToShortDateString() + "        Hasta : " + fechaFin.ToShortDateString())
             End If
             sw.WriteLine(StrDup(cantCaracteres, "="))
             sw.WriteLine(StrDup(cantCaracteres, " "))
@@ -315,6 +317,8 @@ Public Class ProductosVendidos
             Thread.Sleep(3000)
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        Finally
+            If sw IsNot Nothing Then sw.Close()
         End Try
     End Sub
     

@@ -29,7 +29,7 @@ Public Class PantallasEditoresTests
             Next
             pantalla.Buscar()
             Terminado(Ctl(pantalla, "BackgroundWorker1"))
-            Assert.Equal(Format(Now.Hour - 1, "00"), CStr(pantalla.GetType().GetField("HoraIni", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla)))
+            Assert.Equal(Format(Math.Max(Now.Hour - 1, 0), "00"), CStr(pantalla.GetType().GetField("HoraIni", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla)))
         End Using
     End Sub
 
