@@ -13,6 +13,11 @@ Public Class Promociones
     ''' </summary>
     Private msg_error As String
     ''' <summary>
+    ''' Date range read on the UI thread in actualizar and used by the worker.
+    ''' </summary>
+    Private fecha_inicio As Object
+    Private fecha_fin As Object
+    ''' <summary>
     ''' Declared without a type, so calls such as Anula, eliminar and traerTodos are resolved at run
     ''' time.
     ''' </summary>
@@ -40,9 +45,9 @@ Public Class Promociones
         ' Double-clicking the grid also routes here, so hiding btnEditar disables editing both
         ' ways.
         If btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then
-            If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
-                Dim fdoc As New CriteriosExteriorEdit
-                fdoc.Id = CInt(gvPrincipal.GetFocusedRowCellValue(""))
+            If gvPrincipal.GetFocusedRowCellValue("IDMOTOR") <> Nothing Then
+                Dim fdoc As New MotorPromocionesEdit
+                fdoc.Id = CInt(gvPrincipal.GetFocusedRowCellValue("IDMOTOR"))
                 fdoc.ShowDialog()
                 If fdoc.Tag = "1" Then
                     actualizar()
@@ -75,13 +80,13 @@ Public Class Promociones
 
     Public Sub eliminar()
 
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("IDMOTOR") <> Nothing Then
             Dim f As New Mensaje_Confirmacion
             f.Titulo = "Pregunta"
             f.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
             f.ShowDialog()
             If f.Respuesta = True Then
-                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idpartida")) Then
+                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("IDMOTOR")) Then
                     AlertControl1.Show(Me, "Éxito", "Se elimino el registro.", "", My.Resources.Resources.accept)
                     actualizar()
                 Else
@@ -97,7 +102,9 @@ Public Class Promociones
         Dim myFiles As String
         ' GetTempFileName gives a unique path. The suffix makes the final path differ from the
         ' file it creates and ends it in .xls, so the shell opens it with the spreadsheet program.
-        _temp_archivo = My.Computer.FileSystem.GetTempFileName().ToString() & "_datos.xls"
+        Dim _temp_base As String = My.Computer.FileSystem.GetTempFileName().ToString()
+        _temp_archivo = _temp_base & "_datos.xls"
+        System.IO.File.Delete(_temp_base)
         myFiles = _temp_archivo
         gvPrincipal.ExportToXls(myFiles)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
@@ -132,6 +139,8 @@ Public Class Promociones
 
         lblProgreso.Visible = True
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        fecha_inicio = deFechaInicio.EditValue
+        fecha_fin = deFechaFin.EditValue
         hiloDatos.RunWorkerAsync()
     End Sub
 
@@ -141,7 +150,7 @@ Public Class Promociones
     ''' </summary>
     Public Sub actualizar_inicio()
         Try
-            Me.TB = BL.traerTodos(Nothing, Nothing)
+            Me.TB = BL.traerTodos(fecha_inicio, fecha_fin)
         Catch ex As Exception
             msg_error = ex.Message
         End Try
