@@ -74,7 +74,7 @@ Public Class PromocionesCruzadas
     Sub exportar()
         Dim arch As String
         ' The temp name is unique, so repeated exports do not overwrite each other.
-        arch = My.Computer.FileSystem.GetTempFileName.ToString & "_promociones_cruzadas.xls"
+        arch = System.IO.Path.Combine(System.IO.Path.GetTempPath, System.IO.Path.GetRandomFileName & "_promociones_cruzadas.xls")
         gvPrincipal.ExportToXls(arch)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(arch)
