@@ -131,8 +131,8 @@ Public Class PromocionesCruzadasEdit
         BE.fecha_fin = txtFechaFin.EditValue
         BE.Consumo_Actual = txtConsumoActual.EditValue
         BE.importe_minimo = txtImporteConsumo.EditValue
-        ' The stored flag is always "S", whatever chkStockMax shows.
-        BE.flag_stock_max = "S"
+        ' The stored flag is taken from what chkStockMax shows.
+        BE.flag_stock_max = chkStockMax.EditValue
         BE.stock_max = txtStockMax.EditValue
         BE.vigencia_inicio = txtVigenciaInicio.EditValue
         BE.vigencia_fin = txtVigenciaFin.EditValue
