@@ -25,7 +25,7 @@ Public Class Puerto
     Public Sub editar()
         ' The grid double-click also comes through here, so hiding btnEditar blocks editing both
         ' ways.
-        If btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then
+        If btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always AndAlso btnEditar.Enabled Then
             If gvPrincipal.GetFocusedRowCellValue("idpuerto") <> Nothing Then
                 Dim frm As New PuertoEdit
                 frm.Id = gvPrincipal.GetFocusedRowCellValue("idpuerto")
