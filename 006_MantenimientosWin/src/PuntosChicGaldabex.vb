@@ -71,14 +71,14 @@ Public Class PuntosChicGaldabex
         End Try
     End Sub
     Public Sub hilo_saldo_fin()
-        If mensaje_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", mensaje_error, My.Resources.problema)
-            Exit Sub
-        End If
         btnNuevo.Enabled = True
         btnMovimiento.Enabled = True
         btnSaldo.Enabled = True
         BarEditItem1.Visibility = BarItemVisibility.Never
+        If mensaje_error <> "" Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", mensaje_error, My.Resources.problema)
+            Exit Sub
+        End If
         GridView1.Columns.Clear()
         GridControl1.DataSource = TBSaldos
         GridView1.BestFitColumns()
@@ -114,21 +114,22 @@ Public Class PuntosChicGaldabex
     End Sub
     Public Sub hilo_movimiento_inicio()
         Try
+            mensaje_error = ""
             TBMovimientos = BL.movimientosPorTarjeta(txtNumeroTarjeta.EditValue, rgTipoBusqueda.EditValue)
         Catch ex As Exception
             mensaje_error = ex.Message
         End Try
     End Sub
     Public Sub hilo_movimiento_fin()
+        btnNuevo.Enabled = True
+        btnMovimiento.Enabled = True
+        btnSaldo.Enabled = True
+        BarEditItem1.Visibility = BarItemVisibility.Never
         If mensaje_error <> "" Then
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", mensaje_error, My.Resources.problema)
             mensaje_error = ""
             Exit Sub
         End If
-        btnNuevo.Enabled = True
-        btnMovimiento.Enabled = True
-        btnSaldo.Enabled = True
-        BarEditItem1.Visibility = BarItemVisibility.Never
         GridView1.Columns.Clear()
         GridControl1.DataSource = TBMovimientos
         GridView1.BestFitColumns()
@@ -207,14 +208,14 @@ Public Class PuntosChicGaldabex
                 hilo_movimiento_inicio()
             End If
             If TBMovimientos.Rows.Count = 0 Then
-                actualizar_movimientos()
+                hilo_movimiento_inicio()
             End If
             dtTotal = BL.saldoPorTarjeta(txtNumeroTarjeta.EditValue, "T")
             Dim anchodepapel As Integer = 40
 
 
             Dim spoolLocation As String = System.Configuration.ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim objEscritura As System.IO.StreamWriter = System.IO.File.CreateText(spoolLocation)
+            Using objEscritura As System.IO.StreamWriter = System.IO.File.CreateText(spoolLocation)
             objEscritura.WriteLine(Chr(27) & "!" & Chr(17))
             objEscritura.WriteLine(Definiciones.Centrar_Impresion("PUNTOS CHIC", anchodepapel))
             objEscritura.WriteLine(Definiciones.Centrar_Impresion("MOVIMIENTOS DE CONSUMO", anchodepapel))
@@ -259,13 +260,13 @@ Public Class PuntosChicGaldabex
             objEscritura.WriteLine(("Fecha Vencimiento : " & dtTotal.Rows(0).Item("Fecha Vencimiento")).PadRight(anchodepapel))
             objEscritura.WriteLine(Chr(27) & "d" & Chr(8))
             objEscritura.WriteLine(Chr(27) & "i")
-            objEscritura.Close()
+            End Using
 
             Shell("print /d:" & System.Configuration.ConfigurationManager.AppSettings("puerto_impresion_pos") & " """ & spoolLocation & """", AppWinStyle.Hide)
             Threading.Thread.Sleep(3000)
 
         Catch ex As Exception
-            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema.", mensaje_error, My.Resources.problema)
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema.", ex.Message, My.Resources.problema)
 
             Exit Sub
         End Try
