@@ -703,7 +703,7 @@ Partial Class RankingClientes
         Me.GridColumn16.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.GridColumn16.Name = "GridColumn16"
         Me.GridColumn16.OptionsColumn.AllowEdit = False
-        Me.GridColumn16.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "total_inafecto", "{0: #,#.00}")})
+        Me.GridColumn16.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "importe_inafecto", "{0: #,#.00}")})
         Me.GridColumn16.Visible = True
         Me.GridColumn16.VisibleIndex = 7
         Me.GridColumn16.Width = 60
