@@ -187,6 +187,7 @@ Public Class RankingClientes
         ' Actualizar_Fin.
         btnActualizar.Enabled = False
         btnBuscar.Enabled = False
+        GridControl1.Enabled = False
         BackgroundWorker1.RunWorkerAsync()
     End Sub
     Public Sub Actualizar_Incio()
@@ -201,6 +202,7 @@ Public Class RankingClientes
     End Sub
     Public Sub Actualizar_Fin()
         BarEditItem1.Visibility = BarItemVisibility.Never
+        GridControl1.Enabled = True
         btnActualizar.Enabled = True
         btnBuscar.Enabled = True
         If Msje_Error <> "" Then
