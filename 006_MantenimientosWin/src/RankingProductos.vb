@@ -24,8 +24,8 @@ Public Class RankingProductos
         Try
             ' BarItemVisibility 0 is Always and 1 is Never, so a denied permission hides the
             ' button.
-            btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RankingProductos, eTipoAcceso.Consultar), 0, 1)
-            btnImprimir.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RankingProductos, eTipoAcceso.Exportar), 0, 1)
+            btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RankingProductos, eTipoAcceso.Exportar), 0, 1)
+            btnImprimir.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RankingProductos, eTipoAcceso.Imprimir), 0, 1)
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
@@ -211,16 +211,15 @@ Public Class RankingProductos
 #End Region
 #Region "Exportar Excel"
     Sub Exportar()
-        ' Focus returns whether the control took focus. The product grid is tried first, and the
-        ' detail grid only when it cannot take it.
-        If gcProductos.Focus Then
+        ' The detail grid is exported when it holds the focus, and the product grid otherwise.
+        If Not gcDetalle.ContainsFocus Then
             ' GetTempFileName creates an empty temp file, and the suffix makes a separate path
             ' beside it for the export.
             Dim XLS As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Ranking_Productos.xls"
             gvProductos.ExportToXls(XLS)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(XLS)
-        ElseIf gcDetalle.Focus Then
+        Else
             Dim XLS As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Ranking_Productos.xls"
             gcDetalle.ExportToXls(XLS)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
@@ -267,7 +266,7 @@ Public Class RankingProductos
                 row("sublinea") = gvProductos.GetRowCellValue(x, "sublinea")
                 ' Display text is stored so the report shows the same formatting as the grid.
                 row("importe_soles") = gvProductos.GetRowCellDisplayText(x, "importe_soles")
-                row("sublinea") = gvProductos.GetRowCellValue(x, "importe_dolares")
+                row("importe_dolares") = gvProductos.GetRowCellValue(x, "importe_dolares")
                 row("porc_importe_soles") = gvProductos.GetRowCellDisplayText(x, "porc_soles")
                 row("acumulado_soles") = gvProductos.GetRowCellDisplayText(x, "acumulado_soles")
                 row("porc_acumulado_soles") = gvProductos.GetRowCellDisplayText(x, "porc_acumulado")
@@ -311,8 +310,8 @@ Public Class RankingProductos
     End Sub
 
     Private Sub gcProductos_Click(sender As System.Object, e As System.EventArgs) Handles gcProductos.Click
-        ' A click while a detail load is running is ignored rather than starting a second run.
-        If BackgroundWorker2.IsBusy Then
+        ' A click while a ranking or detail load is running is ignored rather than starting a second run.
+        If BackgroundWorker2.IsBusy OrElse BackgroundWorker1.IsBusy Then
             Exit Sub
         End If
         BarEditItem1.Visibility = 0
@@ -320,12 +319,13 @@ Public Class RankingProductos
         btnBuscar.Enabled = False
         gcDetalle.DataSource = Nothing
         gvDetalle.RefreshData()
-        BackgroundWorker2.RunWorkerAsync()
+        BackgroundWorker2.RunWorkerAsync(CStr(gvProductos.GetFocusedRowCellValue("codigo_producto")))
     End Sub
 
     Private Sub BackgroundWorker2_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
+        Msje_Error = ""
         Try
-            TBDet = TelviZo.BusinessLogic.AnalisisCompras_BL.rankingProductoDetalle(CStr(gvProductos.GetFocusedRowCellValue("codigo_producto")))
+            TBDet = TelviZo.BusinessLogic.AnalisisCompras_BL.rankingProductoDetalle(CStr(e.Argument))
         Catch ex As Exception
             Msje_Error = ex.Message
         End Try
