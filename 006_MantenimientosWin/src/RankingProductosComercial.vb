@@ -261,7 +261,9 @@ Public Class RankingProductosComercial
                     End If
 
                     ' With 2 boxes and factor 12, convertidas becomes 24.
-                    tr.Item("convertidas") = tr.Item("cajas") * tr.Item("factor")
+                    If Not IsDBNull(tr.Item("cajas")) Then
+                        tr.Item("convertidas") = tr.Item("cajas") * tr.Item("factor")
+                    End If
 
                 Next
 
