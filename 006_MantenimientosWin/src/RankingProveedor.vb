@@ -80,7 +80,7 @@ Public Class RankingProveedor
                 ' Builds a comma-separated id list from the ranked rows. For ids 7 and 12 this
                 ' gives "7,12,", and the Substring below drops the trailing comma to make "
                 ' a.idpersona not in(7,12)".
-                codigo_proveedor = codigo_proveedor & Fila_resumen("idpersona") & ","
+                If Fila_resumen.RowState <> DataRowState.Deleted Then codigo_proveedor = codigo_proveedor & Fila_resumen("idpersona") & ","
             Next
             ' With no ranked rows the filter stays empty, so every supplier in the range falls
             ' into the OTROS row.
@@ -334,7 +334,7 @@ Public Class RankingProveedor
 
             ' MdiParent must be set, or this loop fails.
             For Each Formulario As Form In Me.MdiParent.MdiChildren
-                If Formulario.Tag = "ORDEN-COMPRA-" & gvDetalle.GetFocusedRowCellValue("idorden") Then
+                If Formulario.Tag = "OC_" & gvDetalle.GetFocusedRowCellValue("idorden") Then
                     Formulario.Focus()
                     Exit Sub
                 End If
@@ -451,7 +451,7 @@ Public Class RankingProveedor
             ' The ranking tab offers the report print and the chart tab offers the chart print,
             ' never both.
             btnImprimirGrafico.Visibility = 1
-            btnImprimir.Visibility = 0
+            btnImprimir.Visibility = IIf(UsuarioBL.EsAccesible(TelviZo.BusinessEntities.General.ePrograma.RankingProveedores, BusinessEntities.Definiciones.eTipoAcceso.Imprimir), 0, 1)
         ElseIf Me.XtraTabControl1.SelectedTabPage Is Me.XtraTabPage2 Then
             btnImprimirGrafico.Visibility = 0
             btnImprimir.Visibility = 1
