@@ -27,6 +27,7 @@ Public Class RankingTablas
         Me.BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         gcProveedor.DataSource = Nothing
         Me.btnBuscar.Enabled = False
+        Me.btnActualizar.Enabled = False
         ' Actualizar_Incio runs on the worker thread and Actualizar_Fin runs once it completes.
         ' btnBuscar stays disabled until then.
         Me.BackgroundWorker1.RunWorkerAsync()
