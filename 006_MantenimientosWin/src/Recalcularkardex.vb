@@ -43,6 +43,13 @@ Public Class Recalcularkardex
             Else
                 e.Cancel = True
             End If
+        ElseIf BackgroundWorker3.IsBusy = True Then
+            If MessageBox.Show("¿Desea Cancelar el Recalculo de Stock?", "Salir", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
+                BackgroundWorker3.WorkerSupportsCancellation = True
+                BackgroundWorker3.CancelAsync()
+            Else
+                e.Cancel = True
+            End If
         End If
     End Sub
 
@@ -88,6 +95,7 @@ Public Class Recalcularkardex
     End Sub
 
     Private Sub BackgroundWorker3_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker3.RunWorkerCompleted
+        If BackgroundWorker3.CancellationPending OrElse Me.IsDisposed Then Exit Sub
         procesoFin2()
     End Sub
 
