@@ -509,8 +509,8 @@ Public Class RecepcionDespachos
             f.idAlmacen2 = gvDocumentos.GetFocusedRowCellValue("idalmacen")
             f.idAlmacenDestino = gvDocumentos.GetFocusedRowCellValue("idalmacen_destino")
             f.idKardexOrigen = gvDocumentos.GetFocusedRowCellValue("idkardex_origen")
-            ' TBDet holds the details loaded by the last click on the header grid; it is not
-            ' reloaded here.
+            ' TBDet is reloaded for the focused header row before it is copied.
+            verdetalle()
             f.TB = TBDet.Copy
             ' Exactly one mode is passed to the picking form, and total wins if both flags are
             ' "S".
@@ -565,7 +565,7 @@ Public Class RecepcionDespachos
                         ' Re-reading this one document with the same state filter confirms it is
                         ' still in '09'. If another session received it, or it falls outside the
                         ' captured range, no row comes back.
-                        If Val(System.Configuration.ConfigurationManager.AppSettings("idalmacen")) > 0 And Idmodulo = 30 Then
+                        If Val(System.Configuration.ConfigurationManager.AppSettings("idalmacen")) > 0 And InStr(System.Configuration.ConfigurationManager.AppSettings("usuario_id").Trim(), "VENTAS") = 1 Then
                             filtro = "a.codigo_documento='007' and a.codigo_estado='09' and idalmacen_destino='" & CInt(Val(System.Configuration.ConfigurationManager.AppSettings("idalmacen"))) & "' and a.idkardex=" & idKardex & ""
                         Else
                             filtro = "a.codigo_documento='007' and a.codigo_estado='09' and a.idkardex=" & idKardex & ""
