@@ -99,8 +99,14 @@ Public Class RecepcionDespachosMerma
     End Sub
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
+        If BackgroundWorker1.CancellationPending Then
+            e.Cancel = True
+        End If
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed OrElse Me.Disposing Then
+            Return
+        End If
         Actualizar_Fin()
     End Sub
     Private Sub btnBuscar_Click(sender As Object, e As EventArgs) Handles btnBuscar.Click
@@ -539,9 +545,9 @@ Public Class RecepcionDespachosMerma
             frm.idAlmacen2 = CInt(gvDocumentos.GetFocusedRowCellValue("idalmacen"))
             frm.idAlmacenDestino = CInt(gvDocumentos.GetFocusedRowCellValue("idalmacen_destino"))
             frm.idKardexOrigen = CInt(gvDocumentos.GetFocusedRowCellValue("idkardex_origen"))
-            ' The picking form gets a copy of the lines last loaded by verdetalle, so its changes
-            ' do not alter TBDet. TBDet is only filled when a header row is clicked; before that
-            ' it is the empty table created with the form.
+            ' The picking form gets a copy of the lines of the focused dispatch, loaded here as
+            ' verdetalle does, so its changes do not alter TBDet.
+            TBDet = Kardex_BL.Listar_Todos_Detalles(frm.idkardex, CInt(cbAlmacen.EditValue))
             frm.TB = TBDet.Copy
 
             If f.Flag_total = "S" Then
