@@ -212,9 +212,10 @@ Public Class Receta_edit
 
                     Dim nRow As DataRow
                     nRow = TBreceta.NewRow
-                    ' The new id is the current row count plus one, so with 3 rows the next line
-                    ' gets idreceta 4.
-                    nRow("idreceta") = IIf(TBreceta.Rows.Count = 0, 1, TBreceta.Rows.Count + 1)
+                    ' The new id is the highest id in the list plus one, so with ids 1, 2 and 4
+                    ' the next line gets idreceta 5.
+                    Dim maxId As Object = TBreceta.Compute("MAX(idreceta)", "")
+                    nRow("idreceta") = If(IsDBNull(maxId), 1, CInt(maxId) + 1)
                     nRow("codigo_producto") = r("codigo_producto")
                     nRow("descripcion") = r("producto")
                     nRow("cantidad") = r("cantidad")
@@ -313,7 +314,7 @@ Public Class Receta_edit
                     Dim ok As Integer = CInt(OrdenDesarrollo_BL.Actualiza_receta(BEorden))
 
 
-                    If OrdenDesarrollo_BL.Actualiza_receta(BEorden) Then
+                    If ok <> 0 Then
 
                         AlertControl1.Show(Me, "Exito", "Se actualizo la Receta", "Ok", My.Resources.ok)
                         padre.Actualizar()
