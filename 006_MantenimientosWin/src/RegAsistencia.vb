@@ -10,6 +10,11 @@ Public Class RegAsistencia
     Dim Reloj As String
     Dim IdReloj As Integer
 
+    Dim Q_FechaInicio As Object
+    Dim Q_FechaFin As Object
+    Dim Q_Sucursal As String
+    Dim Q_Filtro As Integer
+
     Private Sub RegAsistencia_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If BackgroundWorker1.IsBusy Then
             If MessageBox.Show("¿Desea Cancelar la Consulta?", "Salir", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
@@ -21,6 +26,7 @@ Public Class RegAsistencia
     End Sub
 
     Private Sub RegAsistencia_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BackgroundWorker1.WorkerSupportsCancellation = True
         Inicio()
     End Sub
 
@@ -46,8 +52,10 @@ Public Class RegAsistencia
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
+        If BackgroundWorker1.CancellationPending Then e.Cancel = True
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed Then Exit Sub
         Actualizar_Fin()
     End Sub
 
@@ -98,6 +106,10 @@ Public Class RegAsistencia
             BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             btnNuevo.Enabled = False
             btnActualizar.Enabled = False
+            Q_FechaInicio = deFechaInicio.EditValue
+            Q_FechaFin = deFechaFin.EditValue
+            Q_Sucursal = cboSucursal.Codigo
+            Q_Filtro = rgFiltro.SelectedIndex
             BackgroundWorker1.RunWorkerAsync()
         End If
     End Sub
@@ -107,21 +119,21 @@ Public Class RegAsistencia
         Try
             Dim Filtros As String = String.Empty
 
-            If Not IsNothing(deFechaInicio.EditValue) Then
-                Filtros = " and a.FECHA >= '" & MiFecha(CDate(deFechaInicio.EditValue)) & "'"
+            If Not IsNothing(Q_FechaInicio) Then
+                Filtros = " and a.FECHA >= '" & MiFecha(CDate(Q_FechaInicio)) & "'"
             End If
 
-            If Not IsNothing(deFechaFin.EditValue) Then
-                Filtros = Filtros & " and a.FECHA <= '" & MiFecha(CDate(deFechaFin.EditValue)) & "'"
+            If Not IsNothing(Q_FechaFin) Then
+                Filtros = Filtros & " and a.FECHA <= '" & MiFecha(CDate(Q_FechaFin)) & "'"
             End If
 
-            If Not cboSucursal.Codigo = "" Then
-                Filtros = Filtros & " and a.IDSUCURSAL='" & cboSucursal.Codigo & "' "
+            If Not Q_Sucursal = "" Then
+                Filtros = Filtros & " and a.IDSUCURSAL='" & Q_Sucursal & "' "
             End If
 
-            If rgFiltro.SelectedIndex = 0 Then
+            If Q_Filtro = 0 Then
                 Filtros = Filtros & " and a.ENTRADA_SALIDA = 'E' "
-            ElseIf rgFiltro.SelectedIndex = 1 Then
+            ElseIf Q_Filtro = 1 Then
                 Filtros = Filtros & " and a.ENTRADA_SALIDA = 'S' "
             Else
                 Filtros = Filtros & " and (a.ENTRADA_SALIDA = 'E' or a.ENTRADA_SALIDA = 'S') "
