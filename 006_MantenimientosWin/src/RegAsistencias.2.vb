@@ -125,6 +125,10 @@ Partial Public Class RegAsistencias
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", "error", My.Resources.problema)
             Exit Sub
         End If
+        If cbAlmacen.EditValue = "" Then
+            AlertControl1.Show(Me, "Error", "Debe seleccionar al menos una sucursal", "error", My.Resources.problema)
+            Exit Sub
+        End If
         ' The progress item is shown and New/Refresh are disabled before the worker starts, so
         ' they cannot start another search while one runs.
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -158,13 +162,14 @@ Partial Public Class RegAsistencias
                 filtroAlertaTardanza += " and a.FECHA <= '" & MiFecha(CDate(deFechaFin.EditValue)).Substring(0, 8) & "'"
             End If
             ' An empty branch selection ends the search before any query, and TB and TB1 keep
-            ' their previous contents. Only filtro and filtroAlertaTardanza get the branch list;
-            ' filtroDia carries date bounds only.
+            ' their previous contents. filtro, filtroDia and filtroAlertaTardanza all get the
+            ' branch list.
             If cbAlmacen.EditValue <> "" Then
                 filtro += " and a.IDSUCURSAL IN (" & cbAlmacen.EditValue & ") "
+                filtroDia += " and a.IDSUCURSAL IN (" & cbAlmacen.EditValue & ") "
                 filtroAlertaTardanza += " and a.IDSUCURSAL IN (" & cbAlmacen.EditValue & ") "
             Else
-                AlertControl1.Show(Me, "Error", "Debe seleccionar al menos una sucursal", "error", My.Resources.problema)
+                Msje_Error = "Debe seleccionar al menos una sucursal"
                 Exit Sub
             End If
             ' Index 0 keeps entries ('E'), 1 keeps exits ('S'), and any other index keeps both.
