@@ -38,6 +38,8 @@ Partial Public Class RegAsistencias
             Next
         Catch ex As Exception
             Console.Write(ex.Message)
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            Exit Sub
         End Try
 
         ' Running totals go per person, in TB1 row order, so each row's kardex values are the sum
@@ -49,8 +51,8 @@ Partial Public Class RegAsistencias
             For Each Fila As DataRow In TB1.Rows
                 If Fila.Item("persona") = Fila2 Then
                     TotalHorasTrabajadas += Fila.Item("horas_trabajadas1")
-                    ' kardex_horas is written before the minute carry on the same row, so it can
-                    ' read one hour lower than kardex_horas1.
+                    ' kardex_horas is written before the minute carry on the same row and written
+                    ' again when the carry adds an hour.
                     Fila.Item("kardex_horas") = TotalHorasTrabajadas
 
                     TotalMinutosTrabajados += Fila.Item("minutos_trabajados")
@@ -59,6 +61,7 @@ Partial Public Class RegAsistencias
                     If TotalMinutosTrabajados > 59 Then
                         TotalHorasTrabajadas = TotalHorasTrabajadas + 1
                         TotalMinutosTrabajados = TotalMinutosTrabajados - 60
+                        Fila.Item("kardex_horas") = TotalHorasTrabajadas
                     End If
                     ' The "00" format pads to two digits, so 8 h 5 min shows as "08:05". Hours
                     ' above 99 keep all their digits.
@@ -184,6 +187,11 @@ Partial Public Class RegAsistencias
                 ' The deleting user's id comes from the usuario_id setting in the app
                 ' configuration.
                 Respuesta = Persona_BL.Eliminar_Horario_Trabajador(Me.GridView1.GetFocusedRowCellValue("ID"), System.Configuration.ConfigurationManager.AppSettings("usuario_id"))
+
+                If Not Respuesta Then
+                    AlertControl1.Show(Me, "Error", "No se pudo eliminar el registro.", "", My.Resources.problema)
+                    Exit Sub
+                End If
 
                 Dim Rows() As DataRow
                 ' Matching rows are removed from TB locally rather than reloading the data. The ID
