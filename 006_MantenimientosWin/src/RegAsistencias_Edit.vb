@@ -60,8 +60,8 @@ Public Class RegAsistencias_Edit
             ' Only "E" or "S" can be chosen; the refrigerio items have no value and are disabled.
             BE.ENTRADA_SALIDA = rgEntradaSalida.EditValue
             BE.RELOJ = IdReloj
-            ' Date and time come from FechaActual, read once when the form was shown, not at save
-            ' time. Shown at 08:59:40 and saved at 09:01 still stores 08:59:40.
+            ' Date and time come from FechaActual, read again here at save time.
+            FechaActual = Persona_BL.Obtener_FechaRegAsistencia()
             BE.FECHA = FechaActual.Date()
             ' HH is 24-hour, unlike the hh tt on screen: 14:05 shows as 02:05 PM but is stored as
             ' 14:05:00.
