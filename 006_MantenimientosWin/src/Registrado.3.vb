@@ -121,7 +121,7 @@ Partial Public Class Registrado
 
         If XtraTabControl1.SelectedTabPage Is XtraTabPage1 Then
 
-            xRuta1 = My.Computer.FileSystem.GetTempFileName.ToString & "_Documentos_X_Pagar.xls"
+            xRuta1 = System.IO.Path.Combine(System.IO.Path.GetTempPath, System.IO.Path.GetRandomFileName & "_Documentos_X_Pagar.xls")
             BandedGridView1.ExportToXls(xRuta1)
 
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
@@ -129,7 +129,7 @@ Partial Public Class Registrado
 
         ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
 
-            xRuta2 = My.Computer.FileSystem.GetTempFileName.ToString & "_Documentos_X_Cobrar.xls"
+            xRuta2 = System.IO.Path.Combine(System.IO.Path.GetTempPath, System.IO.Path.GetRandomFileName & "_Documentos_X_Cobrar.xls")
             BandedGridView2.ExportToXls(xRuta2)
 
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
