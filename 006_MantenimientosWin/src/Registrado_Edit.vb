@@ -175,11 +175,12 @@ Public Class Registrado_Edit
 
     End Sub
     ''' <summary>
-    ''' Moving focus off the amount editor first makes it commit the typed text into EditValue
-    ''' before it is read.
+    ''' Moving focus off the amount editor and validating it directly first makes it commit the
+    ''' typed text into EditValue before it is read.
     ''' </summary>
     Sub Grabar()
         chOmitirRetencion.Focus()
+        txtImporteAcuenta.DoValidate()
         ' Only zero is rejected; negative amounts pass, since credit notes are preloaded as
         ' negatives.
         If txtImporteAcuenta.EditValue = 0.0 Then

@@ -199,6 +199,8 @@ namespace DevExpress.XtraEditors
         public string DisplayText => GetDisplayText();
 
         public virtual void Reset() => EditValue = null;
+        /// <summary>Validates the editor (its Validating handlers may refuse the value); typed text is already in EditValue.</summary>
+        public bool DoValidate() { var e = new CancelEventArgs(); OnValidating(e); return !e.Cancel; }
         public void RefreshEditValue() => UpdateDisplay();
         public void SelectAll() { if (Inner is TextBoxBase t) t.SelectAll(); }
 
