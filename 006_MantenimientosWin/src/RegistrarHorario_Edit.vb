@@ -95,7 +95,7 @@ Public Class RegistrarHorario_Edit
                 End If
             End If
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 
