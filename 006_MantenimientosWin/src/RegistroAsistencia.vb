@@ -83,7 +83,7 @@ Public Class RegistroAsistencia
             ' editor lands here. Text that is not a number makes CDec throw and ends in the Catch.
             If txtCantidadDevolucion.EditValue = Nothing Then
                 AlertControl1.Show(Me, "Denegado", "Ingrese canidad a devolver", "Denegado", My.Resources.problema)
-            ElseIf CDec(txtCantidadDevolucion.EditValue) = 0 Then
+            ElseIf CDec(txtCantidadDevolucion.EditValue) <= 0 Then
                 AlertControl1.Show(Me, "Denegado", "Ingrese canidad a devolver mayor a cero", "Denegado", My.Resources.problema)
             Else
                 CantDevolver = CDec(txtCantidadDevolucion.EditValue)
