@@ -65,6 +65,8 @@ Public Class RegistroAsistencias
 
         Catch ex As Exception
 
+            btnGrabar.Enabled = False
+            txtNroDoc.Enabled = False
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
 
 
