@@ -12,6 +12,8 @@ Public Class ReporteImportaciones
     Dim TB As New DataTable
     Dim msg_error As String
     Dim BL As New TelviZo.BusinessLogic.Importaciones_BL
+    Dim fechaInicioTexto As String
+    Dim fechaFinTexto As String
 
 #End Region
 
@@ -32,6 +34,7 @@ Public Class ReporteImportaciones
         If obj.Tag = "1" Then
             actualizar()
         End If
+        obj.Dispose()
     End Sub
 
     Sub editar()
@@ -52,7 +55,7 @@ Public Class ReporteImportaciones
     Sub exportar()
         ' The suffix gives the file a unique name and an .xlsx extension, so Process.Start opens
         ' it with the program associated with .xlsx.
-        Dim filename As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_ImportacionesCerradas.xlsx"
+        Dim filename As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & "_ImportacionesCerradas.xlsx")
         gvPrincipal.ExportToXlsx(filename)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(filename)
@@ -78,6 +81,8 @@ Public Class ReporteImportaciones
         bloqueaBotones(False)
         ' The buttons are locked first because RunWorkerAsync throws InvalidOperationException if
         ' the worker is still busy.
+        fechaInicioTexto = deFechaInicio.Text
+        fechaFinTexto = deFechaFin.Text
         hiloDatos.RunWorkerAsync()
     End Sub
 
@@ -110,7 +115,7 @@ Public Class ReporteImportaciones
         ' Errors are stored in msg_error instead of thrown, so actualizar_fin can report them on
         ' the UI thread.
         Try
-            TB = BL.traerImportacionesCerradas(deFechaInicio.Text, deFechaFin.Text)
+            TB = BL.traerImportacionesCerradas(fechaInicioTexto, fechaFinTexto)
 
         Catch ex As Exception
             msg_error = ex.Message
