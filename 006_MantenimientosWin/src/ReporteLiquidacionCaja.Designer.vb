@@ -23,13 +23,14 @@ Partial Class ReporteLiquidacionCaja
         Dim SerializableAppearanceObject4 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
         Dim SerializableAppearanceObject5 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
         Dim SerializableAppearanceObject6 As DevExpress.Utils.SerializableAppearanceObject = New DevExpress.Utils.SerializableAppearanceObject()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.components = New System.ComponentModel.Container()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar2 = New DevExpress.XtraBars.Bar()
         Me.BarStaticItem1 = New DevExpress.XtraBars.BarStaticItem()
         Me.Bar3 = New DevExpress.XtraBars.Bar()
         Me.btnImprimir = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnSalir = New DevExpress.XtraBars.BarLargeButtonItem()
-        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController()
+        Me.BarAndDockingController1 = New DevExpress.XtraBars.BarAndDockingController(Me.components)
         Me.barDockControlTop = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlBottom = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
@@ -758,12 +759,12 @@ Partial Class ReporteLiquidacionCaja
         Me.Vendedor.ImageAlignToText = DevExpress.XtraEditors.ImageAlignToText.None
         Me.Vendedor.LineLocation = DevExpress.XtraEditors.LineLocation.[Default]
         Me.Vendedor.LineOrientation = DevExpress.XtraEditors.LabelLineOrientation.[Default]
-        Me.Vendedor.Location = New System.Drawing.Point(35, 48)
+        Me.Vendedor.Location = New System.Drawing.Point(18, 48)
         Me.Vendedor.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Skin
         Me.Vendedor.Name = "Vendedor"
-        Me.Vendedor.Size = New System.Drawing.Size(43, 15)
+        Me.Vendedor.Size = New System.Drawing.Size(62, 15)
         Me.Vendedor.TabIndex = 13
-        Me.Vendedor.Text = "Desde :"
+        Me.Vendedor.Text = "Vendedor :"
         Me.Vendedor.ToolTipIconType = DevExpress.Utils.ToolTipIconType.None
         '
         'ReporteLiquidacionCaja
