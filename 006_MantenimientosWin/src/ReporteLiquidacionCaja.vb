@@ -14,6 +14,7 @@ Public Class ReporteLiquidacionCaja
     Private Sub btnImprimir_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImprimir.ItemClick
         ' RunWorkerAsync throws InvalidOperationException if the worker is still busy from an
         ' earlier click.
+        If BackgroundWorker1.IsBusy Then Exit Sub
         BackgroundWorker1.RunWorkerAsync()
     End Sub
 
@@ -30,7 +31,7 @@ Public Class ReporteLiquidacionCaja
 
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -45,6 +46,10 @@ Public Class ReporteLiquidacionCaja
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' RunWorkerCompleted is raised on the thread that started the worker, here the UI thread,
         ' so the preview opens there.
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         hilo_fin()
     End Sub
     Public Sub imprimir()
@@ -106,7 +111,7 @@ Public Class ReporteLiquidacionCaja
             Reporte.ShowPreview()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 End Class
