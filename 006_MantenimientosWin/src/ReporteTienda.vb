@@ -13,6 +13,9 @@ Public Class ReporteTienda
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Error al traer la información de tiendas: " & e.Error.Message)
+        End If
 
     End Sub
 
