@@ -65,6 +65,7 @@ Public Class ReposicionesBandejaPredistribuida
         Actualizar_Inicio()
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If IsDisposed OrElse Disposing Then Exit Sub
         Actualizar_Fin()
     End Sub
     Private Sub btnBuscar_Click(sender As System.Object, e As System.EventArgs) Handles btnBuscar.Click
@@ -116,7 +117,7 @@ Public Class ReposicionesBandejaPredistribuida
         fechaIni = deFechaInicio.EditValue
         fechaFin = deFechaFin.EditValue
         BarEditItem1.Visibility = BarItemVisibility.Always
-        btnNuevo.Enabled = True
+        btnNuevo.Enabled = False
         btnEditar.Enabled = False
         btnAnular.Enabled = False
         btnActualizar.Enabled = False
@@ -149,6 +150,7 @@ Public Class ReposicionesBandejaPredistribuida
         BarEditItem1.Visibility = BarItemVisibility.Never
         ' Editar and Auditoria stay disabled after a load, since only these buttons are
         ' re-enabled.
+        btnNuevo.Enabled = True
         btnAnular.Enabled = True
         btnActualizar.Enabled = True
         btnCerrar.Enabled = True
