@@ -46,6 +46,7 @@ Public Class ReposicionesImportar
     Dim tipoTRF As String = ""
     Dim ID_AlmacenOrigenTRF As String = ""
     Dim ID_AlmacenDestinoTRF As String = ""
+    Dim TBGuias As DataTable
 
     Private Property rgFiltro As Object
 
@@ -176,7 +177,11 @@ Public Class ReposicionesImportar
 
 
         ' The form closes after every run, so a new import means opening the screen again.
-        MensajeFinal()
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, "Procesar Transferencias", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            MensajeFinal()
+        End If
         Me.Close()
     End Sub
 
@@ -322,8 +327,7 @@ Public Class ReposicionesImportar
                         newrow("trf_origen") = dr.Item("trf_origen")
 
                         ' idOrigenTrf keeps the last non-null trf_origen met in the whole table.
-                        ' Every header built by this call uses that one value, whichever row it
-                        ' came from.
+                        ' Each header takes the trf_origen stored on its own row.
                         idOrigenTrf = dr.Item("trf_origen")
                     End If
 
@@ -332,6 +336,7 @@ Public Class ReposicionesImportar
             Next
         Catch ex As Exception
             Console.Write(ex.Message)
+            Throw
         End Try
 
         Try
@@ -350,7 +355,7 @@ Public Class ReposicionesImportar
             BELocal = ReposicionesLocal_BL.Obtener_LocalxCodigo(drcabspla("codigo"))
 
             BE.IdReposicion = 0
-            BE.idreposicion_origen = idOrigenTrf
+            BE.idreposicion_origen = IIf(IsDBNull(drcabspla("trf_origen")), 0, drcabspla("trf_origen"))
 
             BE.Fecha_Emision = deFechaInicio.EditValue
             BE.Fecha_Vence = deFechaFin.EditValue
@@ -433,7 +438,7 @@ Public Class ReposicionesImportar
                 Tabla1.AcceptChanges()
 
                 Dim TBDetallesFiltrado() As DataRow
-                TBDetallesFiltrado = TB.Select("codigo=" & drcabspla("codigo") & " and categoria =" & Msg)
+                TBDetallesFiltrado = TB.Select("codigo=" & drcabspla("codigo") & " and categoria =" & Msg & " and local_origen='" & drcabspla("local_origen") & "'")
                 For Each dr As DataRow In TBDetallesFiltrado
 
                     ' SKUs are made unique per codigo and category. Quantity starts at 0 and stock
@@ -459,7 +464,7 @@ Public Class ReposicionesImportar
                 ' Sums every imported row of the same SKU, so two rows of 4 and 6 become a single
                 ' line of 10.
                 For Each TrDrt As DataRow In Tabla1.Rows
-                    TBDetallesFiltrado = TB.Select("codigo=" & drcabspla("codigo") & " and categoria =" & Msg)
+                    TBDetallesFiltrado = TB.Select("codigo=" & drcabspla("codigo") & " and categoria =" & Msg & " and local_origen='" & drcabspla("local_origen") & "'")
                     For Each Row As DataRow In TBDetallesFiltrado
                         If TrDrt("sku") = Row("sku") Then
                             TrDrt("cantidad") = TrDrt("cantidad") + Row("cantidad")
@@ -535,6 +540,7 @@ Public Class ReposicionesImportar
                     ' Only types 12, 13 and 14 issue dispatch guides, and each receives the id
                     ' held in cont after the loop, which is the last header created for this
                     ' category.
+                    TBGuias = Tabla1
                     Select Case cboTipoTransferencia.EditValue
                         Case 12
                             tipoTRF = "DEVOLUCIÓN CD - TIENDAS"
@@ -654,15 +660,15 @@ Public Class ReposicionesImportar
             ' The total is counted first so the last partial guide is closed when nrobarra reaches
             ' it.
             Dim canti As Integer = 0
-            For Each dr In TB.Select("cantidad>0")
+            For Each dr In TBGuias.Select("cantidad>0")
                 canti = canti + 1
             Next
 
-            ' The rows come from the form's TB, not from Procesar's parameter, so every positive
-            ' quantity in the whole import is listed. Lines are cut into guides of Cant_Det each.
+            ' The rows come from the lines Procesar built for the current codigo, origin and
+            ' category, so only their positive quantities are listed. Lines are cut into guides of Cant_Det each.
             ' With Cant_Det = 3 and 7 rows, that gives guides of 3, 3 and 1 line, numbered N, N+1,
             ' N+2.
-            For Each dr In TB.Select("cantidad>0")
+            For Each dr In TBGuias.Select("cantidad>0")
                 nrobarra += 1
 
                 BEDet = New Kardex_BE.DetalleBE
@@ -715,17 +721,18 @@ Public Class ReposicionesImportar
                         ' The flag is raised only for the duration of the two sends and lowered
                         ' right after.
                         General.MQ_EstadoBarridoColasLocales = True
+                        Try
+                            Dim objEnvioMQ As New EnviarColaMQ
+                            objEnvioMQ.sendQueue("guias_slx" & General.PrefijoColas, BEGuia, BEGuia.idreposicion & "," & cont_doc, General.ConexionMQ, General.ConexionMQSQLlOCAL, Definiciones.Maquina)
+                            objEnvioMQ.sendQueue("parte_entrada_slx" & General.PrefijoColas, BEMovInverso, BEGuia.idreposicion & "," & cont_doc, General.ConexionMQ, General.ConexionMQSQLlOCAL, Definiciones.Maquina)
 
-                        Dim objEnvioMQ As New EnviarColaMQ
-                        objEnvioMQ.sendQueue("guias_slx" & General.PrefijoColas, BEGuia, BEGuia.idreposicion & "," & cont_doc, General.ConexionMQ, General.ConexionMQSQLlOCAL, Definiciones.Maquina)
-                        objEnvioMQ.sendQueue("parte_entrada_slx" & General.PrefijoColas, BEMovInverso, BEGuia.idreposicion & "," & cont_doc, General.ConexionMQ, General.ConexionMQSQLlOCAL, Definiciones.Maquina)
-
-                        flagGuardarNota = Reposiciones_BL.ActualizaEstadoEnvioCola(BEGuia.idreposicion, "06")
+                            flagGuardarNota = Reposiciones_BL.ActualizaEstadoEnvioCola(BEGuia.idreposicion, "06")
 
 
-                        AlertControl1.Show(Me, "Éxito", "Se envio la transferencia para ser procesada", "", My.Resources.ok)
-
-                        General.MQ_EstadoBarridoColasLocales = False
+                            Me.Invoke(New MethodInvoker(Sub() AlertControl1.Show(Me, "Éxito", "Se envio la transferencia para ser procesada", "", My.Resources.ok)))
+                        Finally
+                            General.MQ_EstadoBarridoColasLocales = False
+                        End Try
 
                     Else
                         flagGuardarNota = False
@@ -758,8 +765,8 @@ Public Class ReposicionesImportar
         Dim dk As New Documento_BE
         BEMovInverso = New Kardex_BE
 
-        BEMovInverso.IdAlmacen = 16
-        BEMovInverso.IdAlmacen = 16
+        BEMovInverso.IdAlmacen = ID_AlmacenDestinoTRF
+        BEMovInverso.IdAlmacen = ID_AlmacenDestinoTRF
         BEMovInverso.Idalmacen_destino = ID_AlmacenDestinoTRF
         BEMovInverso.Codigo_Estado = "09"
         BEMovInverso.idempresa = ConfigurationManager.AppSettings("idempresa")
