@@ -98,11 +98,6 @@ Public Class ReposicionesImportar
     ''' Stock is checked first because Procesar needs the stock and categoria columns it adds.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-        btnImportar.Enabled = False
-        btnPlantilla.Enabled = False
-        btnProcesar.Enabled = False
-
         verificar_stock()
 
         Dim groups
@@ -278,6 +273,10 @@ Public Class ReposicionesImportar
         ' Processing starts only when the dialog was closed with Tag "1" and the answer was yes.
         If msg.Tag = "1" Then
             If msg.Respuesta Then
+                beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                btnImportar.Enabled = False
+                btnPlantilla.Enabled = False
+                btnProcesar.Enabled = False
                 BackgroundWorker1.RunWorkerAsync()
             End If
         End If

@@ -61,10 +61,6 @@ Public Class ReposicionesImportar2
         End If
     End Sub
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-        btnImportar.Enabled = False
-        btnPlantilla.Enabled = False
-        btnProcesar.Enabled = False
         ' Type 3 checks central stock; all other types check stock in each row's origin store.
         ' Both checks leave stock and categoria in TB, which Procesar needs.
         If cboTipoTransferencia.EditValue = 3 Then
@@ -169,6 +165,10 @@ Public Class ReposicionesImportar2
         ' The work starts only when the dialog was answered and the answer was yes.
         If ms.Tag = "1" Then
             If ms.Respuesta = True Then
+                beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                btnImportar.Enabled = False
+                btnPlantilla.Enabled = False
+                btnProcesar.Enabled = False
                 BackgroundWorker1.RunWorkerAsync()
             End If
         End If
@@ -255,7 +255,7 @@ Public Class ReposicionesImportar2
             Next
 
         Next
-        AlertControl1.Show(Me, "Éxito", "El proceso de transferencia ha finalizado satisfactoriamente", My.Resources.ok)
+        Me.Invoke(New MethodInvoker(Sub() AlertControl1.Show(Me, "Éxito", "El proceso de transferencia ha finalizado satisfactoriamente", My.Resources.ok)))
     End Sub
 
     Public Sub verificar_stock_regular()

@@ -58,11 +58,6 @@ Public Class ReposicionesImportarParametros
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' The buttons stay disabled while processing and are enabled again in RunWorkerCompleted.
-        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-        btnPlantilla.Enabled = False
-        btnProcesar.Enabled = False
-        btnImportar.Enabled = False
         Call Procesar()
     End Sub
 
@@ -71,7 +66,12 @@ Public Class ReposicionesImportarParametros
         btnPlantilla.Enabled = True
         btnProcesar.Enabled = True
         btnImportar.Enabled = True
-        Call MensajeFinal()
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, "Consulte a Sistemas", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            If Not Me.IsDisposed Then AlertControl1.Show(Me, "Éxito", "El proceso de transferencia ha finalizado satisfactoriamente", My.Resources.ok)
+            Call MensajeFinal()
+        End If
         ' The form closes after every run, once the final message is dismissed.
         Me.Close()
     End Sub
@@ -168,9 +168,12 @@ Public Class ReposicionesImportarParametros
             If ed.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' The layout goes through a temporary .xml file because it is stored as text in
                 ' PBE.Archivo.
-                Dim fi As String = My.Computer.FileSystem.GetTempFileName & ".xml"
+                Dim tmp As String = My.Computer.FileSystem.GetTempFileName
+                Dim fi As String = tmp & ".xml"
                 PivotGridControl1.SaveLayoutToXml(fi)
                 PBE.Archivo = System.IO.File.ReadAllText(fi)
+                System.IO.File.Delete(fi)
+                System.IO.File.Delete(tmp)
                 If BLPlantillas.Agregar(PBE) Then
                     AlertControl1.Show(Me, "Grabado", "Se Grabo la Vista Actual", My.Resources.ok)
                     CargaPlantillas()
@@ -207,6 +210,11 @@ Public Class ReposicionesImportarParametros
         mensaje.ShowDialog()
         If mensaje.Tag = "1" Then
             If mensaje.Respuesta = True Then
+                ' The buttons stay disabled while processing and are enabled again in RunWorkerCompleted.
+                beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                btnPlantilla.Enabled = False
+                btnProcesar.Enabled = False
+                btnImportar.Enabled = False
                 Me.BackgroundWorker1.RunWorkerAsync()
             End If
         End If
@@ -218,6 +226,8 @@ Public Class ReposicionesImportarParametros
         Dim RActualizaLocales As Boolean
 
         RC = Reposiciones_BL.EliminarParametrosAuto()
+        If Not RC Then Throw New ApplicationException("No se pudieron eliminar los parámetros anteriores")
+        msgError = 0
 
         ' Every stored automatic parameter is deleted before any row is inserted. The imported
         ' table replaces the whole set rather than merging with it.
@@ -238,9 +248,9 @@ Public Class ReposicionesImportarParametros
             BELocal = ReposicionesLocal_BL.Obtener_LocalxCodigo(x("local"))
             BE.IdLocal = BELocal.IdLocal
             RActualizaLocales = Reposiciones_BL.Nuevo_Parametro_Auto(BE)
+            If Not RActualizaLocales Then msgError += 1
         Next
-        msgError = 0
-        AlertControl1.Show(Me, "Éxito", "El proceso de transferencia ha finalizado satisfactoriamente", My.Resources.ok)
+        If msgError > 0 Then Throw New ApplicationException(msgError & " fila(s) no se pudieron registrar")
     End Sub
 
     Private Sub rgTipo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles rgTipo.SelectedIndexChanged
