@@ -268,7 +268,7 @@ Partial Public Class ReposicionesLocalEdit
 
                     Select Case drCicloPedidoActual("dia_sabado")
                         Case -7
-                            cicloPedidoSemanaSiguiente = "V"
+                            cicloPedidoSemanaSiguiente = "S"
 
                     End Select
 
@@ -583,7 +583,7 @@ Partial Public Class ReposicionesLocalEdit
 
                     ' After a Sunday the gap is simply the next day's code, e.g. D then M gives 2.
                     If (vd1 = 7) Then
-                        nuevod1 = vd2
+                        nuevod1 = vd1 - vd2
                     Else
                         nuevod1 = vd1 - vd2
                     End If
@@ -605,10 +605,10 @@ Partial Public Class ReposicionesLocalEdit
                 End If
             Next
 
-            ' When the last order day is Sunday, the last gap computed in the loop is appended
-            ' again as the closing gap.
+            ' When the last order day is Sunday, the closing gap is the first order day's code,
+            ' i.e. the days from Sunday to it.
             If vd2 = 7 Then
-                rollingDays = rollingDays & "-" & nuevod1.ToString()
+                rollingDays = rollingDays & "-" & (Array.IndexOf(New String() {"L", "M", "MI", "J", "V", "S", "D"}, arrayCicloDespacho(0)) + 1).ToString()
             Else
                 'calculando el ultimo dia
                 'calculo cuantos dias posicionado en el domingo estamos
@@ -662,9 +662,9 @@ Partial Public Class ReposicionesLocalEdit
                 End If
             End If
 
-            ' This replaces whatever was put into txtOrderCycle above, including the "0" for no
-            ' dispatch days.
-            txtOrderCycle.Text = rollingDays
+            ' This replaces whatever was put into txtOrderCycle above when at least one dispatch
+            ' day is flagged.
+            If cicloDespacho.Length > 0 Then txtOrderCycle.Text = rollingDays
             ' Disabled so the derived gaps are shown read-only.
             txtOrderCycle.Enabled = False
 
