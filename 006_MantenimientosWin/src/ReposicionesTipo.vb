@@ -75,8 +75,9 @@ Public Class ReposicionesTipo
     End Sub
 
     Sub Nuevo()
-        Dim Form As New MaestroRepo
-        Form.ShowDialog()
+        Using Form As New MaestroRepo
+            Form.ShowDialog()
+        End Using
         ' The list is reloaded however the dialog was closed.
         Actualizar()
 
@@ -87,9 +88,10 @@ Public Class ReposicionesTipo
         ' blocks editing from the grid as well.
         If btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always And btnEditar.Enabled = True Then
             If GridView2.GetFocusedRowCellValue("idlocal") <> 0 Then
-                Dim edform As New MaestroRepo
-                edform.idlocal = CInt(Me.GridView2.GetFocusedRowCellValue("idlocal"))
-                edform.ShowDialog()
+                Using edform As New MaestroRepo
+                    edform.idlocal = CInt(Me.GridView2.GetFocusedRowCellValue("idlocal"))
+                    edform.ShowDialog()
+                End Using
                 Actualizar()
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
