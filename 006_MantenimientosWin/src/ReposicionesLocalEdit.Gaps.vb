@@ -73,7 +73,11 @@ Partial Public Class ReposicionesLocalEdit
             BE.Prioridad = Val(cboPrioridad.Text)
             BE.Curva_Minima = txtCurvaMinima.EditValue
             BE.Curva_Maxima = txtCurvaMaxima.EditValue
-            BE.IdEmpresa = 1
+            If idempresa <> 0 Then
+                BE.IdEmpresa = idempresa
+            ElseIf BE.IdEmpresa = 0 Then
+                BE.IdEmpresa = 1
+            End If
             ' The store has one brand (reposicion_local.codigo_marca): the first one ticked in the Marca tab, none when none is.
             gvMarcas.UpdateCurrentRow()
             Dim marcas = TBMarcas.Select("ok = True")

@@ -103,7 +103,11 @@ Public Class ReposicionesTipoEdit
             BE.Prioridad = txtPrioridad.EditValue
             BE.Curva_Minima = txtCurvaMinima.EditValue
             BE.Curva_Maxima = txtCurvaMaxima.EditValue
-            BE.IdEmpresa = 1
+            If idempresa <> 0 Then
+                BE.IdEmpresa = idempresa
+            ElseIf BE.IdEmpresa = 0 Then
+                BE.IdEmpresa = 1
+            End If
 
             ' The caller must set flag_nuevo to choose between insert and update.
             If flag_nuevo Then
