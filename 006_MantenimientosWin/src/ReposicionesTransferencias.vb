@@ -92,9 +92,11 @@ Public Class ReposicionesTransferencias
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
+        e.Cancel = BackgroundWorker1.CancellationPending
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed Then Exit Sub
         Actualizar_Fin()
     End Sub
 
