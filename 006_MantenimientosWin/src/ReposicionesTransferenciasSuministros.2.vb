@@ -78,8 +78,10 @@ Partial Public Class ReposicionesTransferenciasSuministros
     End Sub
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
+        e.Cancel = BackgroundWorker1.CancellationPending
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed Then Return
         Actualizar_Fin()
     End Sub
     Private Sub btnBuscar_Click(sender As System.Object, e As System.EventArgs) Handles btnBuscar.Click
@@ -375,8 +377,8 @@ Partial Public Class ReposicionesTransferenciasSuministros
         ' 6155 grants the matching permission.
         btnAnular.Visibility = IIf(UsuarioBL.EsAccesible(6155, Definiciones.eTipoAcceso.Anular), BarItemVisibility.Always, BarItemVisibility.Never)
         btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(6155, Definiciones.eTipoAcceso.Exportar), BarItemVisibility.Always, BarItemVisibility.Never)
-        btnAuditoria.Visibility = True
-        btnEdicionRapida.Visibility = True
+        btnAuditoria.Visibility = BarItemVisibility.Always
+        btnEdicionRapida.Visibility = BarItemVisibility.Always
         btnCerrar.Visibility = IIf(UsuarioBL.EsAccesible(6155, Definiciones.eTipoAcceso.Grabar_Update), BarItemVisibility.Always, BarItemVisibility.Never)
 
     End Sub
