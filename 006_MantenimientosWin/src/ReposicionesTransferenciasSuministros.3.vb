@@ -155,7 +155,7 @@ Partial Public Class ReposicionesTransferenciasSuministros
                             ' amount to give back in CantDevolver.
                             formu.ShowDialog()
 
-                            If msg.Tag = "1" Then
+                            If formu.Tag = "1" Then
                                 Dim datos() As DataRow = Me.TB.Select("idreposicion_origen = " & GridView1.GetFocusedRowCellValue("idreposicion"))
 
                                 Dim id_docuVale = GridView1.GetFocusedRowCellValue("idreposicion")
