@@ -87,9 +87,15 @@ Partial Public Class ReposicionesTransferenciasTelas
 
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
+        If BackgroundWorker1.CancellationPending Then
+            e.Cancel = True
+        End If
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed OrElse Me.Disposing Then
+            Exit Sub
+        End If
         Actualizar_Fin()
     End Sub
 
@@ -366,8 +372,8 @@ Partial Public Class ReposicionesTransferenciasTelas
         btnAnular.Visibility = IIf(UsuarioBL.EsAccesible(TelviZo.BusinessEntities.General.ePrograma.Transferencia_por_temporada_TELAS, eTipoAcceso.Modificar) = True, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
         'Consulta
         btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(TelviZo.BusinessEntities.General.ePrograma.Transferencia_por_temporada_TELAS, eTipoAcceso.Exportar) = True, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
-        btnAuditoria.Visibility = True
-        btnEdicionRapida.Visibility = True
+        btnAuditoria.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        btnEdicionRapida.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         btnCerrar.Visibility = IIf(UsuarioBL.EsAccesible(TelviZo.BusinessEntities.General.ePrograma.Transferencia_por_temporada_TELAS, eTipoAcceso.Cerrar) = True, DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
     End Sub
 
