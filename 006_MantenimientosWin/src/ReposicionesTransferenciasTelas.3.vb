@@ -141,7 +141,7 @@ Partial Public Class ReposicionesTransferenciasTelas
                             frm.Id_Registro = GridView1.GetFocusedRowCellValue("idreposicion")
                             frm.ShowDialog()
 
-                            If M.Tag = "1" Then
+                            If frm.Tag = "1" Then
                                 Dim blah As DataRow()
                                 blah = TB.Select("idreposicion_origen = " & GridView1.GetFocusedRowCellValue("idreposicion"))
                                 Dim idreposicion = GridView1.GetFocusedRowCellValue("idreposicion")
