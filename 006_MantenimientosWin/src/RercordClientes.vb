@@ -137,15 +137,17 @@ Public Class RercordClientes
                     Else
                     End If
                 Next
+
+                TB.AcceptChanges()
+
+                For Each drbis As DataRow In TB.Rows
+                    ' Share of total converted units. Example: 30 units out of a total of 120 gives
+                    ' 25. A zero total throws here, and the catch below reports it as msj_error.
+                    If Not IsDBNull(drbis.Item("unidades_total")) Then
+                        drbis.Item("porc_venta") = (drbis.Item("unidades_total") * 100) / total
+                    End If
+                Next
             End If
-
-            TB.AcceptChanges()
-
-            For Each drbis As DataRow In TB.Rows
-                ' Share of total converted units. Example: 30 units out of a total of 120 gives
-                ' 25. A zero total throws here, and the catch below reports it as msj_error.
-                drbis.Item("porc_venta") = (drbis.Item("unidades_total") * 100) / total
-            Next
             TB.AcceptChanges()
         Catch ex As Exception
             msj_error = ex.Message
@@ -166,10 +168,12 @@ Public Class RercordClientes
             ' Rows with no full box in total are dropped before binding, so the grid, the Excel
             ' export and the printout never show them. Rows whose total_cajas was left null do not
             ' match this filter and stay.
-            Dim result As DataRow() = TB.Select("total_cajas=0")
-            For Each drb As DataRow In result
-                TB.Rows.Remove(drb)
-            Next
+            If TB.Columns.Contains("total_cajas") Then
+                Dim result As DataRow() = TB.Select("total_cajas=0")
+                For Each drb As DataRow In result
+                    TB.Rows.Remove(drb)
+                Next
+            End If
             TB.AcceptChanges()
             gcComisiones.DataSource = TB
             gvComisiones.BestFitColumns()
@@ -301,6 +305,7 @@ Public Class RercordClientes
     End Sub
 
     Private Sub btnImprimir_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImprimir.ItemClick
+        If BackgroundWorker1.IsBusy Then Exit Sub
         If IsNothing(TB) Then Exit Sub
         If TB.Rows.Count = 0 Then Exit Sub
         Me.imprimir()
