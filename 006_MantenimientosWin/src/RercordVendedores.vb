@@ -121,7 +121,9 @@ Public Class RercordVendedores
                 ' Share of the salesperson's total converted units. For example, 24 units out of a
                 ' kp_general of 96 gives 25. If kp_general is 0, the Decimal division throws, and
                 ' the catch below turns that into msj_error.
-                row("porc_venta") = (row("unidades_total") * 100) / kp_general
+                If General.CredencialSistema = General.eCredencial.Demo AndAlso Not IsDBNull(row("unidades_total")) Then
+                    row("porc_venta") = (row("unidades_total") * 100) / kp_general
+                End If
             Next
             TB.AcceptChanges()
 
@@ -147,7 +149,7 @@ Public Class RercordVendedores
             ' 0 in a Select filter, so unconverted rows stay. The rows are collected first and
             ' removed afterwards, because removing rows while enumerating TB.Rows would break the
             ' loop.
-            arrRowsEliminable = TB.Select("total_cajas=0")
+            arrRowsEliminable = If(TB.Columns.Contains("total_cajas"), TB.Select("total_cajas=0"), New DataRow() {})
             For i As Integer = 0 To arrRowsEliminable.Length - 1 Step 1
                 Dim row As DataRow
                 row = arrRowsEliminable(i)
@@ -278,7 +280,7 @@ Public Class RercordVendedores
     Private Sub btnImprimir_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImprimir.ItemClick
         ' TB starts as an empty DataTable, so the row count check is what blocks printing before
         ' any search.
-        If IsNothing(TB) Then
+        If IsNothing(TB) OrElse BackgroundWorker1.IsBusy Then
             Exit Sub
         Else
             If TB.Rows.Count = 0 Then
