@@ -11,6 +11,7 @@ Public Class ResumenLiquidacionCajaDiario
             If cbCaja.EditValue = Nothing Then
                 AlertControl1.Show(Me, "Denegado", "Debe seleccionar una Caja.", "", My.Resources.problema)
                 cbCaja.Focus()
+                Exit Sub
             End If
             For Each x As DataRow In TBCajas.Rows
                 ' Matches on the numbering set in inicio, then takes that register's bank code and
