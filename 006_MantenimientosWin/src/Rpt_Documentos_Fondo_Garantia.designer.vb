@@ -1388,7 +1388,7 @@ Partial Class Rpt_Documentos_Fondo_Garantia
         XrSummary56.FormatString = "{0:n}"
         XrSummary56.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
         XrSummary56.IgnoreNullValues = True
-        XrSummary56.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary56.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.txtFGDolaresGeneral.Summary = XrSummary56
         Me.txtFGDolaresGeneral.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1410,7 +1410,7 @@ Partial Class Rpt_Documentos_Fondo_Garantia
         XrSummary57.FormatString = "{0:n}"
         XrSummary57.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
         XrSummary57.IgnoreNullValues = True
-        XrSummary57.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary57.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel47.Summary = XrSummary57
         Me.XrLabel47.Text = "XrLabel47"
         Me.XrLabel47.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1433,7 +1433,7 @@ Partial Class Rpt_Documentos_Fondo_Garantia
         XrSummary58.FormatString = "{0:n}"
         XrSummary58.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
         XrSummary58.IgnoreNullValues = True
-        XrSummary58.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary58.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.txtTotalSolesGeneral.Summary = XrSummary58
         Me.txtTotalSolesGeneral.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1455,7 +1455,7 @@ Partial Class Rpt_Documentos_Fondo_Garantia
         XrSummary59.FormatString = "{0:n}"
         XrSummary59.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
         XrSummary59.IgnoreNullValues = True
-        XrSummary59.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary59.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.txtFGSolesGeneral.Summary = XrSummary59
         Me.txtFGSolesGeneral.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -1477,7 +1477,7 @@ Partial Class Rpt_Documentos_Fondo_Garantia
         XrSummary60.FormatString = "{0:n}"
         XrSummary60.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
         XrSummary60.IgnoreNullValues = True
-        XrSummary60.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary60.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel44.Summary = XrSummary60
         Me.XrLabel44.Text = "XrLabel44"
         Me.XrLabel44.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1501,7 +1501,7 @@ Partial Class Rpt_Documentos_Fondo_Garantia
         XrSummary61.FormatString = "{0:n}"
         XrSummary61.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
         XrSummary61.IgnoreNullValues = True
-        XrSummary61.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary61.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.txtTotalDolaresGeneral.Summary = XrSummary61
         Me.txtTotalDolaresGeneral.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
