@@ -135,6 +135,7 @@ Public Class RsCampaniaEdit
         BE.Descuento = txtPorcentajeDescuento.EditValue
         If chkCosecha.Checked Then
         Else
+            BE.IdMotor = Nothing
         End If
     End Sub
     Private Sub RsCampaniaEdit_Load(sender As Object, e As EventArgs) Handles Me.Load
