@@ -20,6 +20,7 @@ Public Class RsPersona
         ' RsPersonaEdit reports a save by setting Tag to "1"; any other value leaves the list as
         ' it is.
         If f.Tag = "1" Then actualizar()
+        f.Dispose()
 
     End Sub
     Sub editar()
@@ -31,6 +32,7 @@ Public Class RsPersona
                 f.Id = gvPrincipal.GetFocusedRowCellValue("idpersona")
                 f.ShowDialog()
                 If f.Tag = "1" Then actualizar()
+                f.Dispose()
             End If
         End If
     End Sub
