@@ -70,6 +70,8 @@ Public Class RsPersonaEdit
                     ' returns True.
                     Me.Tag = "1"
                     Me.Close()
+                Else
+                    AlertControl1.Show(Me, "Error", "No se pudieron actualizar los datos.", "", My.Resources.problema)
                 End If
             End If
 
