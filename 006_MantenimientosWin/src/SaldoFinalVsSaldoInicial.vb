@@ -5,6 +5,7 @@ Imports TelviZo.BusinessLogic.ConsultasStock_BL
 Public Class SaldoFinalVsSaldoInicial
     Dim TB As New DataTable
     Dim msg_error As String
+    Dim msg_error_recalculo As String
     Dim BL As New TelviZo.BusinessLogic.AuditoriaInventarios_BL
 
     Public Sub inicio()
@@ -67,10 +68,10 @@ Public Class SaldoFinalVsSaldoInicial
     End Sub
 
     Public Sub actualizar_fin()
-        btnBuscar.Enabled = True
-        btnActualizar.Enabled = True
+        btnBuscar.Enabled = Not BackgroundWorker1.IsBusy
+        btnActualizar.Enabled = Not BackgroundWorker1.IsBusy
         beProgreso.Visibility = BarItemVisibility.Never
-        ' msg_error is shared by both workers. It is cleared after showing so the next run starts
+        ' msg_error is used only by hiloDatos. It is cleared after showing so the next run starts
         ' clean.
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
@@ -146,7 +147,7 @@ Public Class SaldoFinalVsSaldoInicial
             SaldosIniciales_BL.Calcular(txtAnio.EditValue, 0, fecha)
 
         Catch ex As Exception
-            msg_error = ex.Message
+            msg_error_recalculo = ex.Message
         End Try
     End Sub
 
@@ -155,9 +156,9 @@ Public Class SaldoFinalVsSaldoInicial
         btnActualizar.Enabled = True
         btnExportar.Enabled = True
         beProgreso.Visibility = BarItemVisibility.Never
-        If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
-            msg_error = ""
+        If msg_error_recalculo <> "" Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error_recalculo, My.Resources.problema)
+            msg_error_recalculo = ""
         Else
             AlertControl1.Show(Me, "Éxito", "Se recalcularon todos los productos.", "", My.Resources.ok)
             ' Reloads so the grid shows the recalculated figures.
