@@ -87,8 +87,6 @@ Public Class SaldosInicialesEdit
             busGeneral.Codigo = BE.Codigo_Producto
             deFecha.EditValue = BE.Fecha_Inicial
             txtCantidad.EditValue = BE.Cantidad
-            txtCostoUnitarioSoles.EditValue = BE.Precio_MN
-            txtCostoUnitarioDolares.EditValue = BE.Precio_ME
 
             If General.CredencialSistema = General.eCredencial.Nordelor Then
 
@@ -115,6 +113,9 @@ Public Class SaldosInicialesEdit
                 End If
 
             End If
+
+            txtCostoUnitarioSoles.EditValue = BE.Precio_MN
+            txtCostoUnitarioDolares.EditValue = BE.Precio_ME
 
         End If
 
