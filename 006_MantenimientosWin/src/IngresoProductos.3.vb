@@ -177,17 +177,20 @@ Partial Public Class IngresoProductos
             If ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
             Else
                 If My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_logocomercial_pos")) Then
+                    If peFoto.Image IsNot Nothing Then peFoto.Image.Dispose()
                     peFoto.Image = System.Drawing.Image.FromFile(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                 Else
                 End If
             End If
         Else
             If My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_productos_pos") & codigo_producto & ".JPG") Then
+                If peFoto.Image IsNot Nothing Then peFoto.Image.Dispose()
                 peFoto.Image = System.Drawing.Image.FromFile(ConfigurationManager.AppSettings("ruta_productos_pos") & codigo_producto & ".JPG")
             Else
                 If ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                 Else
                     If My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_logocomercial_pos")) Then
+                        If peFoto.Image IsNot Nothing Then peFoto.Image.Dispose()
                         peFoto.Image = System.Drawing.Image.FromFile(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                     Else
                     End If
@@ -227,7 +230,7 @@ Partial Public Class IngresoProductos
 
 
             Dim drNew As DataRow = tabla.NewRow
-            drNew.Item("codigo_detalle") = tabla.Rows.Count + 1
+            drNew.Item("codigo_detalle") = Val(tabla.Compute("MAX(codigo_detalle)", "").ToString()) + 1
             drNew.Item("codigo_producto") = Codigo
             drNew.Item("producto") = Desc_Prod
             drNew.Item("cantidad") = 1
@@ -256,7 +259,7 @@ Partial Public Class IngresoProductos
             For Each row As DataRow In tabla.Rows
                 If row.Item("cantidad") = 0 Then
                     AlertControl1.Show(Me, "Error", "Ingrese la Cantidad", "error", My.Resources.problema)
-                    GridView2.FocusedRowHandle = row.Item("codigo_detalle") - 1
+                    GridView2.FocusedRowHandle = GridView2.GetRowHandle(tabla.Rows.IndexOf(row))
                     GridView2.FocusedColumn = GridView2.Columns("cantidad")
                     GridView2.ShowEditor()
                     Exit Sub

@@ -92,6 +92,7 @@ Partial Public Class SalidaProductos
 
             If ConfigurationManager.AppSettings("ruta_logocomercial_pos") <> "" Then
                 If My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_logocomercial_pos")) Then
+                    If peFoto.Image IsNot Nothing Then peFoto.Image.Dispose()
                     peFoto.Image = Image.FromFile(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                 End If
             End If
@@ -102,11 +103,13 @@ Partial Public Class SalidaProductos
             ' give "C:\Fotos\A1.JPG". With no such file the logo is tried, and if that is missing
             ' too the previous image stays.
             If My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_productos_pos") & codigo_producto & ".JPG") Then
+                If peFoto.Image IsNot Nothing Then peFoto.Image.Dispose()
                 peFoto.Image = Image.FromFile(ConfigurationManager.AppSettings("ruta_productos_pos") & codigo_producto & ".JPG")
             Else
 
                 If ConfigurationManager.AppSettings("ruta_logocomercial_pos") <> "" Then
                     If My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_logocomercial_pos")) Then
+                        If peFoto.Image IsNot Nothing Then peFoto.Image.Dispose()
                         peFoto.Image = Image.FromFile(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                     End If
                 End If
@@ -198,9 +201,9 @@ Partial Public Class SalidaProductos
             Dim nRowD As DataRow
 
             nRowD = tabla.NewRow
-            ' Numbered from 1 by row position when added. Grabar turns it back into a grid row
-            ' handle by subtracting 1, e.g. the third row gets 3 and handle 2.
-            nRowD("codigo_detalle") = tabla.Rows.Count() + 1
+            ' Numbered from 1 as one more than the highest number in the list. Grabar finds the
+            ' grid row handle from the row's position in the table.
+            nRowD("codigo_detalle") = Val(tabla.Compute("MAX(codigo_detalle)", "").ToString()) + 1
             nRowD("codigo_producto") = Codigo
             nRowD("producto") = Desc_Prod
             nRowD("cantidad") = 1
@@ -229,7 +232,7 @@ Partial Public Class SalidaProductos
         For Each dr In tabla.Rows
             If dr("cantidad") = 0 Then
                 AlertControl1.Show(Me, "Error", "Ingrese la Cantidad", "error", My.Resources.problema)
-                GridView2.FocusedRowHandle = dr("codigo_detalle") - 1
+                GridView2.FocusedRowHandle = GridView2.GetRowHandle(tabla.Rows.IndexOf(dr))
                 GridView2.FocusedColumn = GridView2.Columns("cantidad")
                 GridView2.ShowEditor()
                 Exit Sub
@@ -334,7 +337,6 @@ Partial Public Class SalidaProductos
         If Val(GridView2.GetFocusedRowCellValue("codigo_detalle")) > 0 Then
             Dim Mensaje As New Mensaje_Confirmacion
 
-            Mensaje.Dispose()
             Mensaje.Titulo = "Eliminar"
             Mensaje.Mensaje = "Eliminar el Producto : " & GridView2.GetFocusedRowCellValue("producto")
 
@@ -360,6 +362,7 @@ Partial Public Class SalidaProductos
 
                 End If
             End If
+            Mensaje.Dispose()
         Else
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro para eliminar", "error", My.Resources.problema)
         End If
@@ -383,7 +386,6 @@ Partial Public Class SalidaProductos
 
         Dim Mensaje As New Mensaje_Confirmacion
 
-        Mensaje.Dispose()
         Mensaje.Titulo = "Imprimir"
         Mensaje.Mensaje = "Desea imprimir el Doc. Salida : 001-" & ID & ". Si ELIGE NO la impresion se direccionara al archivo " & ConfigurationManager.AppSettings("ruta_impresion_pos")
 
@@ -396,6 +398,7 @@ Partial Public Class SalidaProductos
                 ImprimirTicket_SalidaAlmacen(ID, False)
             End If
         End If
+        Mensaje.Dispose()
 
     End Sub
 
