@@ -135,15 +135,20 @@ Public Class SeguimientoSC
         End Try
     End Sub
     Sub buscarSCFin()
-        btnAuditoria.Enabled = True
-        btnBuscar.Enabled = True
-        btnActualizar.Enabled = True
+        btnAuditoria.Enabled = Not hiloDatos.IsBusy
+        btnBuscar.Enabled = Not hiloDatos.IsBusy
+        btnActualizar.Enabled = Not hiloDatos.IsBusy
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         gcSolicitudes.Enabled = True
-        gcOrdenCompra.DataSource = TBOC
-        gvOrdenCompra.BestFitColumns()
-        gcProforma.DataSource = TBPF
-        gvProformas.BestFitColumns()
+        If msg_error <> "" Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema.", msg_error, My.Resources.problema)
+            msg_error = ""
+        Else
+            gcOrdenCompra.DataSource = TBOC
+            gvOrdenCompra.BestFitColumns()
+            gcProforma.DataSource = TBPF
+            gvProformas.BestFitColumns()
+        End If
     End Sub
 
     Sub actualizar_fin()
@@ -239,7 +244,7 @@ Public Class SeguimientoSC
         gcSolicitudes.Enabled = False
         gcOrdenCompra.Enabled = False
         btnBuscar.Enabled = False
-        btnBuscar.Enabled = False
+        btnActualizar.Enabled = False
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         bwCompras.RunWorkerAsync()
     End Sub
@@ -253,8 +258,8 @@ Public Class SeguimientoSC
     Sub traerDetalleOCFin()
         gcSolicitudes.Enabled = True
         gcOrdenCompra.Enabled = True
-        btnBuscar.Enabled = True
-        btnBuscar.Enabled = True
+        btnBuscar.Enabled = Not hiloDatos.IsBusy
+        btnActualizar.Enabled = Not hiloDatos.IsBusy
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema.", msg_error, My.Resources.problema)
@@ -281,7 +286,7 @@ Public Class SeguimientoSC
         gcSolicitudes.Enabled = False
         gcProforma.Enabled = False
         btnBuscar.Enabled = False
-        btnBuscar.Enabled = False
+        btnActualizar.Enabled = False
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         bwProforma.RunWorkerAsync()
     End Sub
@@ -295,8 +300,8 @@ Public Class SeguimientoSC
     Sub traerdetalleProformaFin()
         gcSolicitudes.Enabled = True
         gcProforma.Enabled = True
-        btnBuscar.Enabled = True
-        btnBuscar.Enabled = True
+        btnBuscar.Enabled = Not hiloDatos.IsBusy
+        btnActualizar.Enabled = Not hiloDatos.IsBusy
         beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema.", msg_error, My.Resources.problema)
