@@ -54,7 +54,7 @@ Public Class SeguimientoTransferencias
             edit.padre = Me
             edit.ShowDialog()
             ' Only an accepted dialog (Tag "1") replaces TBTemp. Otherwise the lines from an
-            ' earlier accepted dialog stay and would be used by the next dispatch.
+            ' earlier accepted dialog for this transfer stay and would be used by the next dispatch.
             If edit.Tag = "1" Then
                 TBTemp = edit.TB.Copy
             End If
@@ -109,7 +109,7 @@ Public Class SeguimientoTransferencias
                     If i = 0 Then
                         AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", "", My.Resources.problema)
                     Else
-
+                        TBTemp = New DataTable
                     End If
 
 
@@ -303,6 +303,10 @@ Public Class SeguimientoTransferencias
     Private Sub gcPrincipal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gcPrincipal.Click
         detalle()
     End Sub
+    Private Sub gvPrincipal_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles gvPrincipal.FocusedRowChanged
+        TBTemp = New DataTable
+        detalle()
+    End Sub
     Public Sub detalle()
         ' A click while the detail worker is busy is dropped, so the detail may belong to the
         ' previously clicked row.
@@ -322,8 +326,10 @@ Public Class SeguimientoTransferencias
         End Try
     End Sub
     Public Sub detalle_fin()
-        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-        bloqueaBotones(True)
+        If Not hiloDatos.IsBusy Then
+            beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            bloqueaBotones(True)
+        End If
         gcPrincipal.Enabled = True
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
