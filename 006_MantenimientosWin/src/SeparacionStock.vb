@@ -94,6 +94,7 @@ Public Class SeparacionStock
         Catch ex As Exception
             ' Errors are kept here and shown from hilo_fin, which runs after the work completes.
             msg_error = ex.Message
+            TB2 = Nothing
         End Try
     End Sub
     Public Sub hilo_fin()
