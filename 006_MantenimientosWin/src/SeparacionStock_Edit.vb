@@ -12,6 +12,8 @@ Public Class SeparacionStock_Edit
     Dim dtTipo As DataTable
     Dim dtDetalle As DataTable
     Dim dtDetalletmp As DataTable
+    Dim dtOrdenBusqueda As DataTable
+    Dim strNumeroBusqueda As String = ""
     Dim BE As New TelviZo.BusinessEntities.SeparacionStock_BE
     Public Property Padre() As SeparacionStock = New SeparacionStock
     Dim SumCantidad As Integer = 0
@@ -173,6 +175,7 @@ Public Class SeparacionStock_Edit
         gcDetalle.DataSource = dtDetalletmp
         dtDetalle.Clear()
         dtDetalle = dtDetalletmp.Copy
+        gcDetalle.DataSource = dtDetalle
 
     End Sub
 
@@ -236,6 +239,10 @@ Public Class SeparacionStock_Edit
                 BE.NUMERO_ORDEN = strNumeroOrden
                 BE.IDAUDITORIA = strIdAuditoria
                 If IdSeparacionStock = 0 Then
+                    SumCantidad = 0
+                    For Each row As DataRow In dtDetalle.Rows
+                        SumCantidad += CInt(row!cantidad)
+                    Next
                     If SumCantidad > 0 Then
                         Dim res As Boolean = TelviZo.BusinessLogic.SeparacionStock_BL.Nuevo(BE, dtDetalle)
                         If res = True Then
@@ -290,7 +297,8 @@ Public Class SeparacionStock_Edit
 
                     If txtNumeroOrden.Text = "" Then
                         AlertControl1.Show(Me, "Advertencia", "Debe Ingresar Nro Orden de Compra", "Advertencia", My.Resources.problema)
-                    Else
+                    ElseIf Not BackgroundWorker1.IsBusy Then
+                        strNumeroBusqueda = txtNumeroOrden.Text
                         BackgroundWorker1.RunWorkerAsync()
                     End If
 
@@ -304,12 +312,17 @@ Public Class SeparacionStock_Edit
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", e.Error.Message, My.Resources.problema)
+            Exit Sub
+        End If
+        dtDetalle = dtOrdenBusqueda
+        dtDetalletmp = dtDetalle.Copy
+        dtDetalletmp.Clear()
         fin()
     End Sub
     Sub inicio()
-        dtDetalle = TelviZo.BusinessLogic.Compra_Orden_BL.Listar_Todos_Detalles3(txtNumeroOrden.Text, " and b.CODIGO_ESTADO='25' ")
-        dtDetalletmp = dtDetalle.Copy
-        dtDetalletmp.Clear()
+        dtOrdenBusqueda = TelviZo.BusinessLogic.Compra_Orden_BL.Listar_Todos_Detalles3(strNumeroBusqueda, " and b.CODIGO_ESTADO='25' ")
     End Sub
     Sub fin()
         If dtDetalle.Rows.Count > 0 Then
@@ -364,12 +377,14 @@ Public Class SeparacionStock_Edit
         gcDetalle.DataSource = dtDetalletmp
         dtDetalle.Clear()
         dtDetalle = dtDetalletmp.Copy
+        gcDetalle.DataSource = dtDetalle
     End Sub
 
     Private Sub btnBuscar_Click(sender As System.Object, e As System.EventArgs) Handles btnBuscar.Click
         If txtNumeroOrden.Text = "" Then
             AlertControl1.Show(Me, "Advertencia", "Debe Ingresar Nro Orden de Compra", "Advertencia", My.Resources.problema)
-        Else
+        ElseIf Not BackgroundWorker1.IsBusy Then
+            strNumeroBusqueda = txtNumeroOrden.Text
             BackgroundWorker1.RunWorkerAsync()
         End If
     End Sub
