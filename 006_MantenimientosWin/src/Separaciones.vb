@@ -52,11 +52,11 @@ Public Class Separaciones
 
     Public Sub actualizar()
         Try
-            ' If the query throws, TB keeps the previous table and the grid shows the last results
-            ' again.
+            ' If the query throws, TB keeps the previous table and an error alert is shown once the
+            ' UI thread is free.
             TB = BL.traerSeparaciones(deFechaInicio.EditValue, deFechaFin.EditValue)
         Catch ex As Exception
-
+            Me.BeginInvoke(New Action(Sub() AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)))
         End Try
     End Sub
 
@@ -130,7 +130,7 @@ Public Class Separaciones
             Dim frm As New Ver_Auditoria
             frm.Id_Registro = GridView1.GetFocusedRowCellValue("idauditoria")
             frm.ShowDialog()
-            actualizar()
+            hilo()
         Else
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
         End If
