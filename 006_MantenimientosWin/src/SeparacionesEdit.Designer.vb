@@ -19,6 +19,7 @@ Partial Class SeparacionesEdit
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Me.deFecha = New DevExpress.XtraEditors.DateEdit()
         Me.txtGlosa = New DevExpress.XtraEditors.TextEdit()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
@@ -33,7 +34,7 @@ Partial Class SeparacionesEdit
         Me.GridColumn7 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn8 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.RepositoryItemCheckEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar3 = New DevExpress.XtraBars.Bar()
         Me.btnAgregar = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnEliminar = New DevExpress.XtraBars.BarLargeButtonItem()
@@ -51,7 +52,7 @@ Partial Class SeparacionesEdit
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
         Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl()
         Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
-        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
         Me.LabelControl2 = New DevExpress.XtraEditors.LabelControl()
         Me.cboResponsable = New Mantenimientos.Win.UC_Buscador_Nuevo()
         Me.cboAlmacen = New DevExpress.XtraEditors.LookUpEdit()
