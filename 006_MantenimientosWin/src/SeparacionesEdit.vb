@@ -101,7 +101,7 @@ Public Class SeparacionesEdit
                 Dim rh_d As DataRow() = TB.Select("codigo_producto='" & row_detalle.Item("codigo_producto") & "'")
                 If rh_d.Length > 0 Then
                     For Each dr As DataRow In rh_d
-                        dr("cantidad") = dr.Item("recepcionar") + 1
+                        dr("cantidad") = dr.Item("cantidad") + row_detalle.Item("cantidad")
                     Next
                 Else
                     Dim dr As DataRow = TB.NewRow
