@@ -251,9 +251,9 @@ Public Class SerieDocumentoEdit
 
                 Dim dtSerie As New Documento_Serie_BE
 
-                ' The duplicate check runs only for new records. It looks for the same serie
-                ' number under the idsucursal app setting, not the branch chosen on the form.
-                dtSerie = Documento_Serie_BL.buscarSeriePorDocumento(cboDocumentos.Codigo, "numero_serie=" & BE.NumeroSerie & " and idsucursal=" & ConfigurationManager.AppSettings("idsucursal"))
+                ' The duplicate check runs only for new records. A serie number is unique per
+                ' document whatever its branch, so no branch is filtered.
+                dtSerie = Documento_Serie_BL.buscarSeriePorDocumento(cboDocumentos.Codigo, "numero_serie=" & BE.NumeroSerie)
 
                 ' A NumeroSerie above 0 means a series already exists, so nothing is saved.
                 If dtSerie.NumeroSerie > 0 Then
