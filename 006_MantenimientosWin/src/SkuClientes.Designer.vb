@@ -263,7 +263,7 @@ Partial Class SkuClientes
         Me.GridColumn4.FieldName = "codigo_producto"
         Me.GridColumn4.Name = "GridColumn4"
         Me.GridColumn4.OptionsColumn.AllowEdit = False
-        Me.GridColumn4.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.None, "codigo_producto", "Total de registros: {0: #,#0}")})
+        Me.GridColumn4.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "codigo_producto", "Total de registros: {0: #,#0}")})
         Me.GridColumn4.Visible = True
         Me.GridColumn4.VisibleIndex = 3
         '
