@@ -45,6 +45,7 @@ Public Class SkuClientes
     ''' and msg_error for hilo_fin to read.
     ''' </summary>
     Sub hilo_inicio()
+        Me.msg_error = ""
         Try
             TB = BL.traerSkuClientes()
         Catch ex As Exception
@@ -57,10 +58,10 @@ Public Class SkuClientes
     ''' table.
     ''' </summary>
     Sub hilo_fin()
+        beProgreso.Visibility = BarItemVisibility.Never
         If Me.msg_error <> "" Then
             Me.AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", Me.msg_error, My.Resources.problema)
         Else
-            beProgreso.Visibility = BarItemVisibility.Never
             ' Binding a freshly loaded table clears all "ok" marks, including after a delete.
             gcSku.DataSource = TB
             gvSku.BestFitColumns()
