@@ -75,6 +75,8 @@ Public Class SkuClientesEdit
 
         End If
 
+        frm.Dispose()
+
     End Sub
 
     Private Sub btnGuardar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnGuardar.ItemClick
@@ -122,6 +124,7 @@ Public Class SkuClientesEdit
     Sub preparar()
 
         ' Adds one entity per grid row. Ruc and idempresa are the same for every row.
+        lista.Clear()
         For Each dr As DataRow In TB.Rows
 
             Dim SKU As New SkuCliente_BE
