@@ -99,7 +99,7 @@ Partial Public Class ClienteEdit
 
         ' Canal code 2 needs a seller. Both 0 and Nothing count as no seller.
         If cboClienteCanalCliente.Codigo = 2 Then
-            If cboVendedores.Codigo = 0 Or cboVendedores.Codigo = Nothing Then
+            If cboVendedores.Codigo = Nothing OrElse cboVendedores.Codigo = 0 Then
                 AlertControl1.Show(Me, "Denegado", "Ingrese Vendedores", "", My.Resources.problema)
                 cboVendedores.Focus()
                 Exit Function

@@ -31,9 +31,9 @@ Partial Public Class SolicitudProducto
 			' a null percentage.
 			FilasCC = TBCentroCosto.Select("1=1")
 
-			' Or evaluates both sides, so an empty code or a code of 0 both count as no warehouse
-			' chosen.
-			If cboAlmacen.Codigo = 0 Or cboAlmacen.Codigo = Nothing Then
+			' OrElse checks for an empty code first, so an empty code or a code of 0 both count as
+			' no warehouse chosen.
+			If cboAlmacen.Codigo = Nothing OrElse cboAlmacen.Codigo = 0 Then
 				AlertControl1.Show(Me, "Denegado", "Debe seleccionar un almacén", , My.Resources.Resources.problema)
 				cboAlmacen.Focus()
 				Exit Sub
@@ -379,6 +379,7 @@ Partial Public Class SolicitudProducto
 				' O'X build "'A1','O''X',".
 				codigos = codigos & "'" & Replace(fila("codigo_producto").ToString, "'", "''") & "',"
 			Next
+			If codigos = "" Then Exit Sub
 			' This drops the trailing comma left by the loop.
 			codigos = codigos.Substring(0, codigos.Length - 1)
 			' The filter refers to alias "a", which must match the query that Actualizar runs.

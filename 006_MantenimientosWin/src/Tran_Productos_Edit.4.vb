@@ -105,8 +105,8 @@ Partial Public Class Tran_Productos_Edit
                 ' becomes 'O''Neil',.
                 codigos += "'" & Replace(Fila("codigo_producto").ToString(), "'", "''") & "',"
             Next
-            ' This drops the trailing comma and needs at least one imported row. With no rows,
-            ' codigos is empty and the length passed here is negative.
+            If codigos = "" Then Exit Sub
+            ' This drops the trailing comma left by the loop.
             codigos = codigos.Substring(0, codigos.Length - 1)
             filtro_general = "a.codigo_producto in (" & codigos & ")"
             Actualizar()
