@@ -130,9 +130,9 @@ Partial Public Class Solicitud_Edit
 
     Private Sub Tran_VentaRapida_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Inicio()
-        ' Set after Inicio so grid editors open by default once the form has loaded. ShowingEditor
+        ' Set after Inicio so grid editors stay closed until the Edit button is used. ShowingEditor
         ' cancels every edit while Editar is False.
-        Editar = True
+        Editar = False
 
     End Sub
 
@@ -348,7 +348,9 @@ Partial Public Class Solicitud_Edit
         Dim archivo As String
         ' GetTempFileName creates an empty .tmp file. Appending a suffix gives a separate .xls
         ' path in the temp folder, and the export is written there.
-        archivo = My.Computer.FileSystem.GetTempFileName().ToString + "_Detalle_Solicitud" & ".xls"
+        Dim temporal As String = My.Computer.FileSystem.GetTempFileName().ToString
+        archivo = temporal + "_Detalle_Solicitud" & ".xls"
+        My.Computer.FileSystem.DeleteFile(temporal)
         gvSolicitud.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with the program Windows associates with .xls.
