@@ -63,6 +63,7 @@ Partial Public Class Solicitud_Edit
 
                 If tcVenta = 0 Then
                     Dim tcComercial As Decimal = Tipo_Cambio_BL.Obtener_TC_Comercial("02", Me.deFechaEmision.EditValue)
+                    tcVenta = tcComercial
                 End If
 
 
