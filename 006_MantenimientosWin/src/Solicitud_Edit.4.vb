@@ -41,6 +41,11 @@ Partial Public Class Solicitud_Edit
                         ' exists. Only new lines get distribution rows.
                         If dr.Item("cantidad") = 0 Then c = 1 Else c = dr.Item("cantidad")
                         row("cantidad_solicitada") = row("cantidad_solicitada") + c
+                        Actualizar(row("codigo_producto").ToString())
+                        For Each rp As DataRow In TB_Dist.Select("codigo_producto='" & row("codigo_producto") & "' and idalmacen='" & row("idalmacen") & "' and porcentaje>0")
+                            rp("cantidad") = row("cantidad_solicitada") * (rp("porcentaje") / 100)
+                            rp("importe") = row("importe_total") * (rp("porcentaje") / 100)
+                        Next
                     Next
                 Else
                     Dim drow As DataRow = TB.NewRow
@@ -93,13 +98,13 @@ Partial Public Class Solicitud_Edit
                         ' Percentage rows get their quantity and amount here. Rows with a zero
                         ' percentage are split by weight in the loop further down.
                         If por > 0 Then
-                            d("cantidad") = dr("cantidad") * (r("porcentaje") / 100)
+                            d("cantidad") = IIf(IsDBNull(dr("cantidad")), 0, dr("cantidad")) * (r("porcentaje") / 100)
                         End If
                         d("centro_costo") = r("centro_costo")
                         d("porcentaje") = IIf(IsDBNull(r("porcentaje")), 0, r("porcentaje"))
                         d("peso") = IIf(IsDBNull(r("peso")), 0, r("peso"))
                         If por > 0 Then
-                            d("importe") = IIf(IsDBNull(dr("importe")), 0, dr("importe")) * (r("porcentaje") / 100)
+                            d("importe") = drow("importe_total") * (r("porcentaje") / 100)
                         End If
                         TB_Dist.Rows.Add(d)
                     Next
@@ -112,12 +117,11 @@ Partial Public Class Solicitud_Edit
             For Each row As DataRow In TB.Rows
                 PESO_FINAL = Nothing : TOTAL_FINAL = Nothing
                 ' Only rows with a zero percentage are weighted, so only their weights are summed.
-                For Each rowB As DataRow In TB_Dist.Select("codigo_producto='" & row("codigo_producto") & "' and porcentaje=0")
+                For Each rowB As DataRow In TB_Dist.Select("codigo_producto='" & row("codigo_producto") & "' and idalmacen='" & row("idalmacen") & "' and porcentaje=0")
                     PESO_FINAL = PESO_FINAL + IIf(IsDBNull(rowB("peso")), 0, rowB("peso"))
                 Next
-                ' If the product is on lines for several warehouses, the total of the last
-                ' matching line is the one used.
-                For Each rowT As DataRow In TB.Select("codigo_producto='" & row("codigo_producto") & "'")
+                ' The total is taken from the line for the same product and warehouse.
+                For Each rowT As DataRow In TB.Select("codigo_producto='" & row("codigo_producto") & "' and idalmacen=" & row("idalmacen"))
                     TOTAL_FINAL = rowT("importe_total")
                 Next
 
@@ -131,7 +135,7 @@ Partial Public Class Solicitud_Edit
                 Else
                     TOTAL_INDIVIDUAL = Nothing
                 End If
-                For Each row2 As DataRow In TB_Dist.Select("codigo_producto='" & row("codigo_producto") & "' and porcentaje=0")
+                For Each row2 As DataRow In TB_Dist.Select("codigo_producto='" & row("codigo_producto") & "' and idalmacen='" & row("idalmacen") & "' and porcentaje=0")
                     If Not IsDBNull(row2("peso")) Then
                         row2("importe") = TOTAL_INDIVIDUAL * IIf(IsDBNull(row2("peso")), 0, row2("peso"))
                     End If
@@ -165,7 +169,9 @@ Partial Public Class Solicitud_Edit
         Actualizar_Labels()
         ' Reopens the picker after every accepted selection, so the user can keep adding products.
         ' The chain stops only when the dialog closes without setting Tag to "1".
-        If f.Tag = 1 Then Call Producto()
+        Dim reabrir As Boolean = (f.Tag = 1)
+        f.Dispose()
+        If reabrir Then Call Producto()
     End Sub
 
     Public Sub Actualizar(ByVal codigo_producto As String)
@@ -206,9 +212,9 @@ Partial Public Class Solicitud_Edit
         Next
         ' This is nonzero only where a stored line total differs from quantity times price.
         Descuento = TotalPU - SubTotal
-        ' This equals SubTotal × IGV / 100, e.g. 200 at 18 gives 36. It is taken over the whole
-        ' subtotal, including lines flagged as non-taxable.
-        Impuesto = SubTotal * (1 + (IGV / 100)) - SubTotal
+        ' This equals the taxable subtotal × IGV / 100, e.g. 200 at 18 gives 36. It is taken over
+        ' the subtotal less the lines flagged as non-taxable.
+        Impuesto = (SubTotal - Inafecto) * (1 + (IGV / 100)) - (SubTotal - Inafecto)
     End Sub
     Public Sub Distribucion()
         ' Needs a focused row with a product code. Otherwise it only shows an alert.
@@ -239,9 +245,9 @@ Partial Public Class Solicitud_Edit
         Next
         Dim TOTAL_FINAL, PESO_FINAL, TOTAL_INDIVIDUAL As Decimal
         TOTAL_FINAL = Nothing : PESO_FINAL = Nothing
-        ' Unlike the split in Producto, this sums the weight of every row for the product and
-        ' warehouse, including percentage rows.
-        For Each rowB As DataRow In TB_Dist.Select("codigo_producto='" & codigo_producto & "' and idalmacen='" & idalmacen & "'")
+        ' As in the split in Producto, this sums only the weights of rows with a zero percentage
+        ' for the product and warehouse.
+        For Each rowB As DataRow In TB_Dist.Select("codigo_producto='" & codigo_producto & "' and idalmacen='" & idalmacen & "' and porcentaje=0")
             PESO_FINAL = PESO_FINAL + IIf(IsDBNull(rowB("peso")), 0, rowB("peso"))
         Next
         ' Nothing for a Decimal is 0, so a zero total weight leaves the factor at 0.
@@ -250,7 +256,7 @@ Partial Public Class Solicitud_Edit
         Else
             TOTAL_INDIVIDUAL = (gvSolicitud.GetFocusedRowCellValue("importe_total") / PESO_FINAL)
         End If
-        For Each row2 As DataRow In TB_Dist.Select("codigo_producto='" & codigo_producto & "' and idalmacen='" & idalmacen & "'")
+        For Each row2 As DataRow In TB_Dist.Select("codigo_producto='" & codigo_producto & "' and idalmacen='" & idalmacen & "' and porcentaje=0")
             If row2("peso") > 0 Then
                 row2("importe") = TOTAL_INDIVIDUAL * IIf(IsDBNull(row2("peso")), 0, row2("peso"))
             End If
