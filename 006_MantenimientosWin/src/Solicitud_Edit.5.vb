@@ -314,7 +314,8 @@ Partial Public Class Solicitud_Edit
 
             ' The extension is appended to the temporary name, so WriteAllText writes to a
             ' different path than the file GetTempFileName created.
-            Dim path As String = My.Computer.FileSystem.GetTempFileName() & "_repx"
+            Dim tempBase As String = My.Computer.FileSystem.GetTempFileName()
+            Dim path As String = tempBase & "_repx"
             Dim plantilla As String = ""
 
             plantilla = Plantilla_BL.traerPlantilla(5003, "S")
@@ -322,11 +323,14 @@ Partial Public Class Solicitud_Edit
             ' before any preview.
             If plantilla = "" Then
                 AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
+                IO.File.Delete(tempBase)
                 Return
             End If
             IO.File.WriteAllText(path, plantilla)
 
             frm.LoadLayout(path)
+            IO.File.Delete(path)
+            IO.File.Delete(tempBase)
             frm.SqlConnection1.ConnectionString = General.Conexion()
             frm.DataSource = Dataset
             frm.ShowPreview()
