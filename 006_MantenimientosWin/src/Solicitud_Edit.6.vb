@@ -24,7 +24,6 @@ Partial Public Class Solicitud_Edit
                     If BE.Codigo_Estado <> "10" Then
                         If BE.Flag_Aprobado <> "S" Then
                             Dim form_pos As New Mensaje_Confirmacion
-                            form_pos.Dispose()
                             form_pos.Titulo = "Aprobar"
                             ' The order number is zero-padded to seven digits. For example, 42
                             ' becomes "001-0000042".
@@ -38,7 +37,6 @@ Partial Public Class Solicitud_Edit
                                     Dim Numero_OC As String
                                     Numero_OC = "001-" & Numero_Orden.ToString("0000000")
                                     Dim form As New Motivo_Referencia
-                                    form.Dispose()
                                     form.Titulo = "Comentario"
                                     form.PWD = False
                                     form.ShowDialog()
@@ -59,8 +57,10 @@ Partial Public Class Solicitud_Edit
                                             AlertControl1.Show(Me, "Error", "No se aprobo la Orden de Compra N°: " & Numero_OC, "error", My.Resources.problema)
                                         End If
                                     End If
+                                    form.Dispose()
                                 End If
                             End If
+                            form_pos.Dispose()
                         End If
                     Else
                         AlertControl1.Show(Me, "Error", "Una Orden de Compra atendida no se puede aprobar", "error", My.Resources.problema)
@@ -177,6 +177,7 @@ Partial Public Class Solicitud_Edit
 
                 If form.Respuesta Then
                     Dim estado_items As Boolean
+                    Dim item_fallido As Boolean = False
                     ' Only rows with less served than requested are liquidated. Fully served rows
                     ' are left as they are.
                     For Each fila As DataRow In TB.Rows
@@ -186,13 +187,14 @@ Partial Public Class Solicitud_Edit
                                 estado_items = True
                             Else
                                 estado_items = False
+                                item_fallido = True
                             End If
                         End If
                     Next
 
                     ' If no row was pending, estado_items stays False and the request is reported
                     ' as not liquidated.
-                    If estado_items Then
+                    If estado_items And Not item_fallido Then
                         If Compra_Solicitud_BL.cambiaEstadoSC(IdSolicitud, IdAuditoria, nuevo_estado, "CAMBIO AL ESTADO LIQUIDADO", "",
                             "update compras_solicitud_detalle set codigo_estado='40' where idsolicitud='" & IdSolicitud & "' ") Then
                             AlertControl1.Show(Me, "Éxito", "Se Liquido la Solicitud N°: " & numero_solicitud, "", My.Resources.ok)

@@ -38,7 +38,6 @@ Partial Public Class Tran_Orden_Compra_Edit
                     If BE.Codigo_Estado <> "10" Then
                         If BE.Flag_Aprobado <> "S" Then
                             Dim msg As New Mensaje_Confirmacion
-                            msg.Dispose()
                             msg.Titulo = "Aprobar"
                             ' The number is shown as "001-" plus seven zero-padded digits, so
                             ' order 42 reads 001-0000042. Approval works on the header read back
@@ -52,7 +51,6 @@ Partial Public Class Tran_Orden_Compra_Edit
                                     Dim codigo As String = "001-" & Me.Numero_Orden.ToString("0000000")
                                     Dim msgm As Motivo_Referencia
                                     msgm = New Motivo_Referencia
-                                    msgm.Dispose()
                                     msgm.Titulo = "Comentario"
                                     msgm.PWD = False
                                     msgm.ShowDialog()

@@ -8,7 +8,6 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
     Public Sub Distribucion()
         If GridView2.GetFocusedRowCellValue("codigo_producto") <> "" Then
             Dim F As New Tran_Distribucion
-            F.Dispose()
 
             F.Codigo_Producto = GridView2.GetFocusedRowCellValue("codigo_producto")
             F.Cantidad = GridView2.GetFocusedRowCellValue("cantidad")

@@ -230,7 +230,6 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
                         ' An order that is already approved falls through with no message.
                         If Me.BE.Flag_Aprobado <> "S" Then
                             Dim frm As New Mensaje_Confirmacion
-                            frm.Dispose()
                             frm.Titulo = "Aprobar"
                             frm.Mensaje = "¿Desea aprobar la Orden de Compra N°: 001-" + Numero_Orden.ToString("0000000") & "?, si ha realizado cambios primero debe guardarlos"
                             frm.ShowDialog()
@@ -240,7 +239,6 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
                                 If frm.Respuesta = True Then
                                     Dim Compra As String = "001-" & Numero_Orden.ToString("0000000")
                                     Dim frmM As New Motivo_Referencia
-                                    frmM.Dispose()
                                     frmM.Titulo = "Comentario"
                                     frmM.PWD = False
                                     frmM.ShowDialog()

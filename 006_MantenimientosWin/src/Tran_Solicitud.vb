@@ -172,7 +172,6 @@ Public Class Tran_Solicitud
                         ' A request already at code '05' is skipped without any message.
                         If GridView1.GetFocusedRowCellValue("codigo_estado") <> "05" Then
                             Dim Msg As New Mensaje_Confirmacion
-                            Msg.Dispose()
                             Msg.Titulo = "Anular"
                             Msg.Mensaje = "¿Desea anular la Solicitud N°: " & GridView1.GetFocusedRowCellValue("documento")
                             Msg.ShowDialog()
