@@ -798,6 +798,7 @@ Partial Class Solicitudes
         Me.GridBand5.AppearanceHeader.Options.UseTextOptions = True
         Me.GridBand5.AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
         Me.GridBand5.Columns.Add(Me.BandedGridColumn7)
+        Me.GridBand5.Columns.Add(Me.BandedGridColumn8)
         Me.GridBand5.Columns.Add(Me.GridColumn11)
         Me.GridBand5.Columns.Add(Me.GridColumn12)
         Me.GridBand5.Columns.Add(Me.BandedGridColumn3)
