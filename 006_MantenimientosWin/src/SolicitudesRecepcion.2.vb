@@ -50,9 +50,11 @@ Partial Public Class SolicitudesRecepcion
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
+        If BackgroundWorker1.CancellationPending Then e.Cancel = True
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed Then Return
         Actualizar_Fin()
     End Sub
 
@@ -68,9 +70,9 @@ Partial Public Class SolicitudesRecepcion
     End Sub
 
     Public Sub Exportar()
-        ' The suffix is added to the path of the temp file GetTempFileName creates, so the export
-        ' is written to a separate file beside it.
-        Dim ArchivoTemp As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Recepcion_Solicitudes_Pendientes.xls"
+        ' The suffix is added to a unique name in the temp folder, so the export is written to
+        ' its own file there.
+        Dim ArchivoTemp As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString() & "_Recepcion_Solicitudes_Pendientes.xls")
 
         If XtraTabControl1.SelectedTabPage Is XtraTabPage1 Then
             ' Only the master or detail view that has focus on the selected tab is exported.
@@ -91,6 +93,8 @@ Partial Public Class SolicitudesRecepcion
                 End If
             End If
         End If
+
+        If Not System.IO.File.Exists(ArchivoTemp) Then Return
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.
