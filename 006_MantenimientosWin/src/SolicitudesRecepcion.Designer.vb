@@ -1057,7 +1057,7 @@ Partial Class SolicitudesRecepcion
         Me.GridColumn43.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.GridColumn43.Name = "GridColumn43"
         Me.GridColumn43.OptionsColumn.AllowEdit = False
-        Me.GridColumn43.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "cantidad", "{0: #,#.0000}")})
+        Me.GridColumn43.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "cantidad_solicitada", "{0: #,#.0000}")})
         Me.GridColumn43.Visible = True
         Me.GridColumn43.VisibleIndex = 3
         Me.GridColumn43.Width = 41
@@ -1752,7 +1752,7 @@ Partial Class SolicitudesRecepcion
         Me.GridColumn61.GroupFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.GridColumn61.Name = "GridColumn61"
         Me.GridColumn61.OptionsColumn.AllowEdit = False
-        Me.GridColumn61.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "cantidad", "{0: #,#.0000}")})
+        Me.GridColumn61.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "cantidad_solicitada", "{0: #,#.0000}")})
         Me.GridColumn61.Visible = True
         Me.GridColumn61.VisibleIndex = 3
         Me.GridColumn61.Width = 41
