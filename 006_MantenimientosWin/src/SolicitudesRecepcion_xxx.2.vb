@@ -28,7 +28,7 @@ Partial Public Class SolicitudesRecepcion_xxx
             ' Status "05" is a voided document, the same code Inicio colours as voided.
             If BandedGridView1.GetFocusedRowCellValue("codigo_estado") <> "05" Then
                 If BandedGridView1.GetFocusedRowCellValue("flag_aprobado") <> "S" Then
-                    Dim frm As New EnvioAprobacion
+                    Using frm As New EnvioAprobacion
                     frm.ShowDialog()
                     ' A Tag of 1 means the user confirmed the approval dialog. Otherwise nothing
                     ' is sent.
@@ -36,10 +36,15 @@ Partial Public Class SolicitudesRecepcion_xxx
                         ' The document number is read before the refresh, so the alert names the
                         ' row that was sent.
                         estado = BandedGridView1.GetFocusedRowCellValue("documento")
-                        Compra_Solicitud_BL.envioAprobacion(BandedGridView1.GetFocusedRowCellValue("idsolicitud"), frm.codigo_usuario)
-                        AlertControl1.Show(Me, "Exito", "Se envió el documento : " & estado & " para su aprobación", "", My.Resources.accept)
-                        Actualizar()
+                        Try
+                            Compra_Solicitud_BL.envioAprobacion(BandedGridView1.GetFocusedRowCellValue("idsolicitud"), frm.codigo_usuario)
+                            AlertControl1.Show(Me, "Exito", "Se envió el documento : " & estado & " para su aprobación", "", My.Resources.accept)
+                            Actualizar()
+                        Catch ex As Exception
+                            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+                        End Try
                     End If
+                    End Using
 
                 Else
                     AlertControl1.Show(Me, "Denegado", "El documento ya fue aprobado", "", My.Resources.problema)
@@ -163,8 +168,10 @@ Partial Public Class SolicitudesRecepcion_xxx
         Dim ruta As String
         ' The name ends in .xls so that Process.Start opens the file with the program registered
         ' for that extension.
-        ruta = My.Computer.FileSystem.GetTempFileName.ToString & "_Solicitudes_Aprobadas.xls"
+        Dim rutaBase As String = My.Computer.FileSystem.GetTempFileName.ToString
+        ruta = rutaBase & "_Solicitudes_Aprobadas.xls"
         BandedGridView1.ExportToXls(ruta)
+        My.Computer.FileSystem.DeleteFile(rutaBase)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(ruta)
     End Sub
@@ -208,7 +215,7 @@ Partial Public Class SolicitudesRecepcion_xxx
 
     Public Sub Anular()
         Try
-            If BandedGridView1.GetFocusedRowCellValue("idorden") > 0 Then
+            If BandedGridView1.GetFocusedRowCellValue("idsolicitud") > 0 Then
                 ' A row already in status 05 gets no message here.
                 If BandedGridView1.GetFocusedRowCellValue("codigo_estado") <> "05" Then
                     Dim frm As New Mensaje_Confirmacion
@@ -222,7 +229,7 @@ Partial Public Class SolicitudesRecepcion_xxx
                         If frm.Respuesta = True Then
                             ' The number is captured before Actualizar rebinds the grid.
                             document = BandedGridView1.GetFocusedRowCellValue("numero_solicitud")
-                            If Compra_Solicitud_BL.Anula(BandedGridView1.GetFocusedRowCellValue("idorden"), BandedGridView1.GetFocusedRowCellValue("idauditoria")) = True Then
+                            If Compra_Solicitud_BL.Anula(BandedGridView1.GetFocusedRowCellValue("idsolicitud"), BandedGridView1.GetFocusedRowCellValue("idauditoria")) = True Then
                                 AlertControl1.Show(Me, "Anulado", "Se anulo la Solicitud N°: " & document, "ok", My.Resources.ok)
                                 Actualizar()
                             Else
@@ -259,7 +266,6 @@ Partial Public Class SolicitudesRecepcion_xxx
                 If BandedGridView1.GetFocusedRowCellValue("codigo_estado") <> "05" Then
                     If BandedGridView1.GetFocusedRowCellValue("flag_aprobado") <> "S" Then
                         Dim frm As New Mensaje_Confirmacion
-                        frm.Dispose()
                         frm.Titulo = "Aprobar"
                         frm.Mensaje = "¿Desea aprobar la Orden de Compra N°: " & BandedGridView1.GetFocusedRowCellValue("documento")
                         frm.ShowDialog()
@@ -267,7 +273,6 @@ Partial Public Class SolicitudesRecepcion_xxx
                             If frm.Respuesta = True Then
                                 referencia = BandedGridView1.GetFocusedRowCellValue("documento")
                                 Dim frm_pwd As New Motivo_Referencia
-                                frm_pwd.Dispose()
                                 frm_pwd.Titulo = "Comentario"
                                 frm_pwd.PWD = False
                                 frm_pwd.ShowDialog()
@@ -282,9 +287,11 @@ Partial Public Class SolicitudesRecepcion_xxx
                                         AlertControl1.Show(Me, "Error", "No se aprobo la Orden de Compra N°: " & referencia, "error", My.Resources.problema)
                                     End If
                                 End If
+                                frm_pwd.Dispose()
 
                             End If
                         End If
+                        frm.Dispose()
                     End If
                 Else
                     AlertControl1.Show(Me, "Error", "Una Orden de Compra anulada no se puede aprobar", "error", My.Resources.problema)
