@@ -371,7 +371,7 @@ Partial Class SolicitudesRecepcion_xxx
         Me.GridColumn2.ShowButtonMode = DevExpress.XtraGrid.Views.Base.ShowButtonModeEnum.Default
         Me.GridColumn2.SortMode = DevExpress.XtraGrid.ColumnSortMode.Default
         Me.GridColumn2.SummaryItem.DisplayFormat = "{0: #,#.0000}"
-        Me.GridColumn2.SummaryItem.FieldName = "cantidad"
+        Me.GridColumn2.SummaryItem.FieldName = "cantidad_solicitada"
         Me.GridColumn2.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
         Me.GridColumn2.UnboundType = DevExpress.Data.UnboundColumnType.Bound
         Me.GridColumn2.Visible = True
