@@ -285,7 +285,7 @@ Public Class Stock
         Msje_Error = ""
         Try
             TB = ConsultasStock_BL.Listar_Saldos_Almacen(codigo_almacen, Codigo_Categoria, Codigo_Linea, Codigo_Temporada, Codigo_Marca, Filtro, TipoBusqueda, True, Flag_Stock_Cero_Consultas, Costos, False)
-            dibujar()
+            Me.Invoke(New MethodInvoker(AddressOf dibujar))
         Catch ex As Exception
             Msje_Error = ex.Message
         End Try
@@ -403,6 +403,7 @@ Public Class Stock
     ''' a query result.
     ''' </summary>
     Public Sub imprimir()
+        If IsNothing(TB) Then Exit Sub
         Dim DS As New DataSet
         DS = Rpt_Logistica_BL.reporteStock()
         Dim DR As DataRow
@@ -451,7 +452,7 @@ Public Class Stock
             AlertControl1.Show(Me, "Denegado", "No se encontraron códigos para recalcular.", "", My.Resources.problema)
             Exit Sub
         End If
-        If BackgroundWorker2.IsBusy = True Then
+        If BackgroundWorker1.IsBusy = True Or BackgroundWorker2.IsBusy = True Then
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", "error", My.Resources.problema)
             Exit Sub
         End If

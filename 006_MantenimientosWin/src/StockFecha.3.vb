@@ -39,7 +39,7 @@ Partial Public Class StockFecha
             End If
 
 
-            dibujar()
+            Me.Invoke(New MethodInvoker(AddressOf dibujar))
             Dim TbListaDetalles As New DataTable
             ' The box and bottle columns exist only under the Coloso credential.
             If TelviZo.BusinessEntities.General.CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.Coloso Then
