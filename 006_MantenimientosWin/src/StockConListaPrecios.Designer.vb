@@ -19,6 +19,7 @@ Partial Class StockConListaPrecios
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(StockConListaPrecios))
         Me.PivotGridControl1 = New DevExpress.XtraPivotGrid.PivotGridControl()
         Me.PivotGridField1 = New DevExpress.XtraPivotGrid.PivotGridField()
@@ -41,7 +42,7 @@ Partial Class StockConListaPrecios
         Me.cbAlmacen = New DevExpress.XtraEditors.LookUpEdit()
         Me.LabelControl7 = New DevExpress.XtraEditors.LabelControl()
         Me.btnBuscar = New DevExpress.XtraEditors.SimpleButton()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar3 = New DevExpress.XtraBars.Bar()
         Me.btnActualizar = New DevExpress.XtraBars.BarLargeButtonItem()
         Me.btnExportar = New DevExpress.XtraBars.BarLargeButtonItem()
@@ -54,7 +55,7 @@ Partial Class StockConListaPrecios
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
-        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl()
+        Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
         CType(Me.PivotGridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
         CType(Me.cbListaPrecios.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
