@@ -17,6 +17,7 @@ Public Class StockConListaPrecios
     End Sub
   
     Public Sub actualizar()
+        If BackgroundWorker1.IsBusy Then Return
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         btnActualizar.Enabled = False
         btnExportar.Enabled = False
@@ -26,13 +27,15 @@ Public Class StockConListaPrecios
     End Sub
 
     ''' <summary>
-    ''' Runs on the worker thread. If the query throws, TB keeps its previous table and hilo_fin
-    ''' binds that.
+    ''' Runs on the worker thread. If the query throws, TB is emptied and the exception is
+    ''' passed on to RunWorkerCompleted.
     ''' </summary>
     Public Sub hilo_inicio()
         Try
             TB = ConsultasStock_BL.stockConListaPrecios(CInt(cbAlmacen.EditValue), CInt(cbListaPrecios.EditValue))
         Catch ex As Exception
+            TB = New DataTable
+            Throw
         End Try
 
     End Sub
@@ -64,6 +67,9 @@ Public Class StockConListaPrecios
         ' requests cancellation; touching disposed controls here would throw.
         If Me.IsDisposed Then Return
         hilo_fin()
+        If e.Error IsNot Nothing Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", e.Error.Message, My.Resources.problema)
+        End If
     End Sub
 
 #End Region
