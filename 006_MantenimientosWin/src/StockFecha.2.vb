@@ -233,15 +233,17 @@ Partial Public Class StockFecha
 
         ' A checked combo gives a value such as "1, 4, 7". Removing spaces and splitting gives
         ' {"1","4","7"}.
-        Codigo_Linea = (cbLinea.EditValue.ToString.Replace(" ", "")).Split(",")
+        Codigo_Linea = (Convert.ToString(cbLinea.EditValue).Replace(" ", "")).Split(",")
 
         ' Val reads only the leading number, so "3,5" gives 3 and passes. When no season is
-        ' chosen, Codigo_Temporada keeps the value from the previous load.
+        ' chosen, Codigo_Temporada is cleared.
         If Val(cboTemporada.Codigo) > 0 Then
             Codigo_Temporada = (cboTemporada.Codigo).Split(",")
+        Else
+            Codigo_Temporada = Nothing
         End If
 
-        Codigo_Marca = (cbMarca.EditValue.ToString.Replace(" ", "")).Split(",")
+        Codigo_Marca = (Convert.ToString(cbMarca.EditValue).Replace(" ", "")).Split(",")
 
         ' TipoBusqueda is set only when there is filter text. With an empty filter it keeps its
         ' earlier value.
