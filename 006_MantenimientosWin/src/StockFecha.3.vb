@@ -23,6 +23,9 @@ Partial Public Class StockFecha
 
 #Region "Metodos Privados"
 
+    Private FilasRecalculo As New List(Of DataRow)
+    Private AlmacenRecalculo As Object
+    Private PorAlmacenRecalculo As Object
 
     Public Sub CargarDatos_Inicio()
         Msje_Error = ""
@@ -198,7 +201,7 @@ Partial Public Class StockFecha
             AlertControl1.Show(Me, "Denegado", "No se encontraron códigos para recalcular.", "", My.Resources.problema)
         ElseIf BackgroundWorker1.IsBusy Then
             AlertControl1.Show(Me, "Denegado", "Se esta procesando una consulta previa, primero debe cancelarla.", "", My.Resources.problema)
-        ElseIf BackgroundWorker2.IsBusy Then
+        ElseIf BackgroundWorker2.IsBusy OrElse BackgroundWorker3.IsBusy Then
             AlertControl1.Show(Me, "Denegado", "Se esta procesando un recalculo de producto, primero debe cancelarlo", "", My.Resources.problema)
         Else
             Posicion = 0
@@ -244,6 +247,12 @@ Partial Public Class StockFecha
                 AlertControl1.Show(Me, "Denegado", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", Msje_Error, My.Resources.problema)
             ElseIf Recalcular_Kardex_Inicio Then
                 Posicion = Posicion
+                FilasRecalculo = New List(Of DataRow)
+                For i As Integer = 0 To GridView1.DataRowCount - 1
+                    FilasRecalculo.Add(GridView1.GetDataRow(i))
+                Next
+                AlmacenRecalculo = cbAlmacen.EditValue
+                PorAlmacenRecalculo = chkVerStockPorAlmacen.EditValue
                 BackgroundWorker3.RunWorkerAsync()
             End If
         Catch ex As Exception
@@ -254,22 +263,20 @@ Partial Public Class StockFecha
     Public Sub procesoInicio2()
         Msje_Error = ""
         Try
-            If chkVerStockPorAlmacen.EditValue Then
+            If PorAlmacenRecalculo Then
                 ' Rows are read through GridView1, so only rows the grid currently shows are
                 ' recalculated. The range is the whole current calendar year, not the year of the
                 ' chosen date.
-                For i As Integer = 0 To GridView1.DataRowCount - 1
-                    Dim drProducto As DataRow = GridView1.GetDataRow(i)
+                For Each drProducto As DataRow In FilasRecalculo
                     ' The day-first string relies on the current culture to parse as 1 January and
                     ' 31 December. Recalcular_Kardex keeps only the last product's result.
                     Recalcular_Kardex = ConsultasStock_BL.Kardex_Producto_Recalculo(drProducto("codigo_producto"), drProducto("idalmacen"), CDate("01/01/" & Now.Year), CDate("31/12/" & Now.Year))
                 Next
             Else
-                For i As Integer = 0 To GridView1.DataRowCount - 1
-                    Dim drProducto As DataRow = GridView1.GetDataRow(i)
+                For Each drProducto As DataRow In FilasRecalculo
                     ' With per-warehouse view off, every product is recalculated against the
                     ' combo's value.
-                    Recalcular_Kardex = ConsultasStock_BL.Kardex_Producto_Recalculo(drProducto("codigo_producto"), cbAlmacen.EditValue, CDate("01/01/" & Now.Year), CDate("31/12/" & Now.Year))
+                    Recalcular_Kardex = ConsultasStock_BL.Kardex_Producto_Recalculo(drProducto("codigo_producto"), AlmacenRecalculo, CDate("01/01/" & Now.Year), CDate("31/12/" & Now.Year))
                 Next
             End If
         Catch ex As Exception
