@@ -385,6 +385,8 @@ Partial Public Class StockFecha
             AlertControl1.Show(Me, "Denegado", "Se esta procesando un recalculo de producto, primero debe cancelarlo", "", My.Resources.problema)
         ElseIf BackgroundWorker4.IsBusy Then
             AlertControl1.Show(Me, "Denegado", "Se esta procesando un envio masivo de producto, primero debe cancelarlo", "", My.Resources.problema)
+        ElseIf BackgroundWorker5.IsBusy Then
+            AlertControl1.Show(Me, "Denegado", "Se esta procesando un WhiteLabel, primero debe cancelarlo", "", My.Resources.problema)
         Else
             Dim frmConfirmacion As New Mensaje_Confirmacion
             frmConfirmacion.Titulo = "Pregunta"

@@ -6,7 +6,7 @@ Partial Public Class StockFecha
 
 #Region "Subir Stock"
     ''' <summary>
-    ''' Starts the stock upload on BackgroundWorker6 only when TB has rows, workers 1 to 5 are idle
+    ''' Starts the stock upload on BackgroundWorker6 only when TB has rows, workers 1 to 6 are idle
     ''' and the user confirms. Checks run in order, and only the first failing one shows its alert.
     ''' </summary>
     Private Sub btnSubirStock_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -27,6 +27,8 @@ Partial Public Class StockFecha
             AlertControl1.Show(Me, "Denegado", "Se esta procesando un recalculo de producto, primero debe cancelarlo", "", My.Resources.problema)
         ElseIf Me.BackgroundWorker5.IsBusy Then
             AlertControl1.Show(Me, "Denegado", "Se esta procesando un WhiteLabel, primero debe cancelarlo", "", My.Resources.problema)
+        ElseIf Me.BackgroundWorker6.IsBusy Then
+            AlertControl1.Show(Me, "Denegado", "Se esta procesando una carga de Stock, primero debe esperar que termine", "", My.Resources.problema)
         Else
             ' Posicion is reset before the dialog opens, so it is zeroed even when the user
             ' declines.
@@ -48,6 +50,7 @@ Partial Public Class StockFecha
                     Me.BackgroundWorker6.RunWorkerAsync()
                 End If
             End If
+            Confirm.Dispose()
         End If
     End Sub
 #End Region
