@@ -17,6 +17,7 @@ Public Class Sucursales
         If _win.Tag = "1" Then
             actualizar()
         End If
+        _win.Dispose()
     End Sub
     Public Sub editar()
         ' Double-clicking the grid also calls this, so the visibility check keeps editing off
@@ -32,6 +33,7 @@ Public Class Sucursales
                 If _win.Tag = "1" Then
                     actualizar()
                 End If
+                _win.Dispose()
             End If
         End If
     End Sub
@@ -88,6 +90,7 @@ Public Class Sucursales
             ' The audit trail is keyed by idauditoria, not by idsucursal.
             _win.Id_Registro = gvPrincipal.GetFocusedRowCellValue("idauditoria")
             _win.ShowDialog()
+            _win.Dispose()
         End If
     End Sub
     Public Sub salir()
