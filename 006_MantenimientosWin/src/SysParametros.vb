@@ -6,7 +6,7 @@ Public Class SysParametros
         actualizar()
     End Sub
     Sub nuevo()
-        Dim v As New SysParametros
+        Dim v As New SysParametrosEdit
         v.ShowDialog()
         ' The dialog sets Tag to "1" only when it saved, so the list reloads only then.
         If v.Tag = "1" Then
