@@ -36,6 +36,9 @@ Public Class TarjetaAPReporte
             Me.AlertControl1.Show(Me, "Error", "Debe seleccionar un parametro de busqueda", msg_error, My.Resources.problema)
             Exit Sub
         End If
+        If Me.hiloDatos.IsBusy Then
+            Exit Sub
+        End If
         ' Hidden again in Actualizar_fin on both success and failure.
         Me.beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         Me.hiloDatos.RunWorkerAsync()
