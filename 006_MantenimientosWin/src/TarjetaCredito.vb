@@ -143,7 +143,7 @@ Public Class TarjetaCredito
     ''' The whole file is read into memory. Its length must fit in an Integer.
     ''' </summary>
     Private Function GetByteArray(ByVal strFileName As String) As Byte()
-        Dim objFileStream As New FileStream(strFileName, FileMode.Open)
+        Dim objFileStream As New FileStream(strFileName, FileMode.Open, FileAccess.Read)
         Dim objBinaryReader As New BinaryReader(objFileStream)
         Dim bytPicture() As Byte = New Byte(CType(objFileStream.Length, Integer)) {}
         bytPicture = objBinaryReader.ReadBytes(Convert.ToInt32(objFileStream.Length))
