@@ -45,15 +45,16 @@ Public Class TendenciaPrecios
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         filtro = ""
+        msg_error = ""
+        Dim p As Object() = CType(e.Argument, Object())
 
         Try
-            ' Val turns a blank or non-numeric supplier code into 0.
-            tb = BLHistorial.TendenciaPrecios(deFechaInicio.EditValue, deFechaFin.EditValue, Val(cboProveedor.Codigo), cboProductos.Codigo, cbMoneda.EditValue, filtro)
+            tb = BLHistorial.TendenciaPrecios(p(0), p(1), p(2), p(3), p(4), filtro)
 
         Catch ex As Exception
-            ' On failure tb keeps the previous result, so RunWorkerCompleted rebinds the last
-            ' successful table.
+            ' On failure tb is cleared, so RunWorkerCompleted shows the error and an empty grid.
             msg_error = ex.Message
+            tb = New DataTable
         End Try
     End Sub
 
@@ -62,8 +63,11 @@ Public Class TendenciaPrecios
     End Sub
 
     Private Sub HistorialPrecios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' The query started here runs before the currency list and its default are assigned below,
-        ' so it reads whatever cbMoneda holds at that moment.
+        ' The currency list and its default are assigned first, so the query started below uses them.
+        cbMoneda.Properties.DataSource = Varios_BL.ListaCBMonedas("", "")
+        ' The value must match a codigo_moneda in the list, since that is the ValueMember.
+        cbMoneda.EditValue = "01"
+
         If Codigo_producto <> "" Then
             deFechaInicio.EditValue = Fecha_inicio
             deFechaFin.EditValue = Now
@@ -75,16 +79,15 @@ Public Class TendenciaPrecios
             End With
         End If
         deFechaFin.EditValue = Now
-
-        cbMoneda.Properties.DataSource = Varios_BL.ListaCBMonedas("", "")
-        ' The value must match a codigo_moneda in the list, since that is the ValueMember.
-        cbMoneda.EditValue = "01"
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         gcTendencia.DataSource = tb
         gvTendencia.BestFitColumns()
         progres.Visibility = BarItemVisibility.Never
+        If msg_error <> "" Then
+            AlertControl1.Show(Me, "Error", msg_error, "error", My.Resources.problema)
+        End If
     End Sub
     Sub hilo()
         ' Only one query runs at a time; a second request is refused with an alert rather than
@@ -93,7 +96,8 @@ Public Class TendenciaPrecios
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", "error", My.Resources.problema)
         Else
             progres.Visibility = BarItemVisibility.Always
-            BackgroundWorker1.RunWorkerAsync()
+            ' Val turns a blank or non-numeric supplier code into 0.
+            BackgroundWorker1.RunWorkerAsync(New Object() {deFechaInicio.EditValue, deFechaFin.EditValue, Val(cboProveedor.Codigo), cboProductos.Codigo, cbMoneda.EditValue})
         End If
     End Sub
 
