@@ -410,7 +410,7 @@ Partial Class TicketRecaudacion
         'GridColumn5
         '
         Me.GridColumn5.Caption = "Fecha"
-        Me.GridColumn5.DisplayFormat.FormatString = "dd/MM/yyyy hh:mm:ss"
+        Me.GridColumn5.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
         Me.GridColumn5.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.GridColumn5.FieldName = "FECHA"
         Me.GridColumn5.GroupFormat.FormatString = "d"
