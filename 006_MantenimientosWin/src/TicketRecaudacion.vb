@@ -38,6 +38,7 @@ Public Class TicketRecaudacion
 
             Me.BandedGridView1.BestFitColumns()
         Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 
