@@ -59,6 +59,8 @@ Public Class TicketRecaudacionDatosTortevex
     Sub Grabar()
         Try
             If Validar() Then
+                nrotrx = CInt(txtNroTrx.EditValue)
+                nrocaja = CInt(txtNroCaja.EditValue)
                 ' Tag "1" is the only confirmed-save signal; every other close path leaves Tag
                 ' untouched.
                 Me.Tag = "1"
