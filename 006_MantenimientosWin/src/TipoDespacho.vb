@@ -112,6 +112,7 @@ Public Class TipoDespacho
             Case 3
                 objeto = Form_merma
         End Select
+        If objeto Is Nothing Then Return
         ' Calls through Object are late bound, so each target form needs a public Idmodulo member.
         ' Formulario must be an MDI container, or setting MdiParent fails.
         objeto.MdiParent = Me.Formulario
@@ -149,6 +150,17 @@ Public Class TipoDespacho
             rgTipoDespacho.Properties.Items(2).Enabled = True
         ElseIf _flag_merma = "N" Then
             rgTipoDespacho.Properties.Items(2).Enabled = False
+        End If
+
+        ' A selected item that was disabled above gives way to the first enabled item, or to none.
+        If rgTipoDespacho.SelectedIndex >= 0 AndAlso Not rgTipoDespacho.Properties.Items(rgTipoDespacho.SelectedIndex).Enabled Then
+            rgTipoDespacho.EditValue = Nothing
+            For Each item As DevExpress.XtraEditors.Controls.RadioGroupItem In rgTipoDespacho.Properties.Items
+                If item.Enabled Then
+                    rgTipoDespacho.EditValue = item.Value
+                    Exit For
+                End If
+            Next
         End If
 
     End Sub
