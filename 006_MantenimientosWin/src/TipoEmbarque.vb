@@ -34,6 +34,7 @@ Public Class TipoEmbarque
         If f.Tag = "1" Then
             actualizar()
         End If
+        f.Dispose()
     End Sub
 
     Public Sub editar()
@@ -58,12 +59,16 @@ Public Class TipoEmbarque
         If f.Tag = "1" Then
             actualizar()
         End If
+        f.Dispose()
 
     End Sub
 
     Public Sub anular()
 
         Dim msg As Mensaje_Confirmacion
+        If gvPrincipal.GetFocusedRowCellValue("idtipo_embarque") = Nothing Then
+            Exit Sub
+        End If
         ' "02" is the unchecked value of the Activo column, so rows that are already inactive skip
         ' the prompt.
         If gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "02" Then
@@ -109,6 +114,7 @@ Public Class TipoEmbarque
         Dim f As New Ver_Auditoria
         f.Id_Registro = gvPrincipal.GetFocusedRowCellValue("idauditoria")
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 
