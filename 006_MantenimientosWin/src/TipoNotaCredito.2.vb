@@ -113,6 +113,7 @@ Partial Public Class TipoNotaCredito
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         Actualizar_Fin()
     End Sub
 
@@ -261,7 +262,7 @@ Partial Public Class TipoNotaCredito
             Dim strWhere As String = "1=1 "
             Dim idsucursal As Integer = ConfigurationManager.AppSettings("idsucursal")
             If Codigo_documento <> "" Then
-                strWhere += " and a.codigo_document ('" & Codigo_documento & "','" & ConfigurationManager.AppSettings("doc_ticket_notacredito") & "') "
+                strWhere += " and a.codigo_documento in ('" & Codigo_documento & "','" & ConfigurationManager.AppSettings("doc_ticket_notacredito") & "') "
             End If
             ' A branch of 0 drops the branch filter, because it is only added when idsucursal is
             ' above 0.
