@@ -327,6 +327,63 @@ Public Class PantallasComercialPedidosTests
         End Try
     End Sub
 
+    ''' <summary>Promociones lists the promotions of the range it shows (this month): one of 2001 is left out.</summary>
+    <Fact>
+    Public Sub PromocionesListaSoloLasDelRangoDeFechas()
+        Dim vigente = CInt(Ejecutar("INSERT INTO motor_promocion (idtipo_promocion, descripcion, codigo_estado, fecha_inicio, fecha_fin) VALUES (1, 'PROMO RANGO', '01', CURRENT_DATE, CURRENT_DATE + 1) RETURNING idmotor"))
+        Dim antigua = CInt(Ejecutar("INSERT INTO motor_promocion (idtipo_promocion, descripcion, codigo_estado, fecha_inicio, fecha_fin) VALUES (1, 'PROMO 2001', '01', '2001-01-01', '2001-01-31') RETURNING idmotor"))
+        Try
+            Using pantalla As New Promociones
+                pantalla.Show()
+                Esperar(Function() Ctl(pantalla, "gcPrincipal").DataSource IsNot Nothing)
+                Dim ids = DirectCast(Ctl(pantalla, "gcPrincipal").DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IDMOTOR"))).ToList()
+                Assert.Contains(vigente, ids)
+                Assert.DoesNotContain(antigua, ids)
+            End Using
+        Finally
+            Ejecutar("DELETE FROM motor_promocion WHERE idmotor IN (@a, @b)", "@a", vigente, "@b", antigua)
+        End Try
+    End Sub
+
+    ''' <summary>Promociones, Eliminar on the focused promotion, confirmed, deletes it.</summary>
+    <Fact>
+    Public Sub PromocionesEliminaLaPromocionElegida()
+        Dim id = CInt(Ejecutar("INSERT INTO motor_promocion (idtipo_promocion, descripcion, codigo_estado, fecha_inicio, fecha_fin) VALUES (1, 'PROMO BORRAR', '01', CURRENT_DATE, CURRENT_DATE + 1) RETURNING idmotor"))
+        Try
+            Using pantalla As New Promociones
+                pantalla.Show()
+                Esperar(Function() Ctl(pantalla, "gcPrincipal").DataSource IsNot Nothing)
+                Dim vista = Ctl(pantalla, "gvPrincipal")
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "IDMOTOR")) = id)
+                Confirmando(Sub() pantalla.eliminar())
+                Terminado(Ctl(pantalla, "hiloDatos"))
+            End Using
+            Assert.Equal(0, CInt(Ejecutar("SELECT COUNT(*) FROM motor_promocion WHERE idmotor = @m", "@m", id)))
+        Finally
+            Ejecutar("DELETE FROM motor_promocion WHERE idmotor = @m", "@m", id)
+        End Try
+    End Sub
+
+    ''' <summary>PromocionesCruzadasEdit stores Stock Max as its check shows it: unchecked, N.</summary>
+    <Fact>
+    Public Sub PromocionesCruzadasEditGrabaStockMaxDesmarcado()
+        Dim nombre = "CRUZADA STOCK " & Now.Ticks
+        Try
+            Using pantalla As New PromocionesCruzadasEdit
+                pantalla.Show()
+                Ctl(pantalla, "txtNombre").EditValue = nombre
+                Ctl(pantalla, "chkStockMax").Checked = False
+                pantalla.guardar()
+            End Using
+            Assert.Equal("N", CStr(Ejecutar("SELECT flag_stock_max FROM promocion_cruzada WHERE nom_promocion = @n", "@n", nombre)))
+        Finally
+            For Each t In {"promocion_cruzada_sucursal", "promocion_cruzada_categoria"}
+                Ejecutar("DELETE FROM " & t & " WHERE idpromocion_cruzada IN (SELECT idpromocion_cruzada FROM promocion_cruzada WHERE nom_promocion = @n)", "@n", nombre)
+            Next
+            Ejecutar("DELETE FROM promocion_cruzada WHERE nom_promocion = @n", "@n", nombre)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub MotorPromocionesEditGrabaSoloLaSucursalYLaFormaDePagoMarcadas()
         Dim descripcion = "PROMO MARCADAS " & Now.Ticks

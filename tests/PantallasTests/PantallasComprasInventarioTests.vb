@@ -222,6 +222,26 @@ Public Class PantallasComprasInventarioTests
         Assert.Equal("CONFORME", BE.Obs_Aprobado)
     End Sub
 
+    ''' <summary>Solicitudes > Anular of a saved request still pending: confirmed, the request is annulled (05).</summary>
+    <Fact>
+    Public Sub SolicitudPendienteSeAnulaAlConfirmar()
+        Dim id = Compra_Solicitud_BL.Nuevo(New Compra_Solicitud_BE With {.Fecha_Solicitud = Today, .Detalles = New List(Of Compra_Solicitud_BE.DetalleBE) From {
+                                           New Compra_Solicitud_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad_Solicitada = 2, .IdAlmacen = 1}}}, Nothing)
+        Confirmando(Sub()
+                        General.TB_Estados = Estado_BL.Listar_Todos()
+                        Using pantalla As New Tran_Solicitud
+                            pantalla.Show()
+                            Dim vista = Ctl(pantalla, "GridView1"), limite = Now.AddSeconds(30)
+                            Do
+                                Application.DoEvents()
+                            Loop Until (vista.RowCount > 0 AndAlso Ctl(pantalla, "btnNuevo").Enabled) OrElse Now > limite
+                            vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idsolicitud")) = id)
+                            pantalla.Anular()
+                        End Using
+                    End Sub)
+        Assert.Equal("05", Compra_Solicitud_BL.Obtener_Cabecera(id).Codigo_Estado)
+    End Sub
+
     ''' <summary>Saldo Inicial del Producto (220): a saved balance whose quantity alone is changed (30 at 12.50) is saved with the total cost of the
     ''' new quantity, 375.00 (it kept the old total, 312.50).</summary>
     <Fact>
@@ -237,6 +257,26 @@ Public Class PantallasComprasInventarioTests
             Assert.Equal(375D, SaldosIniciales_BL.Obetener("1", 2025, "1000100002").Costo_MN)
         Finally
             Ejecutar("DELETE FROM saldos_iniciales WHERE anio = 2025 AND codigo_producto = '1000100002'")
+        End Try
+    End Sub
+
+    ''' <summary>Saldo Inicial del Producto (220) under Nordelor, which keeps bottles in boxes: a saved balance of 24 bottles (2 boxes of 12) at
+    ''' 24.00 a box opens with its total cost, 48.00.</summary>
+    <Fact>
+    Public Sub SaldoInicialEnCajasMuestraSuCostoTotal()
+        SaldosIniciales_BL.Nuevo(New SaldosIniciales_BE With {.Codigo_Almacen = "1", .Anio = 2025, .Codigo_Producto = "3000100001", .Fecha_Inicial = New Date(2025, 1, 1),
+            .Cantidad = 24, .Costo_MN = 48D, .Precio_MN = 24D})
+        Dim credencial = General.CredencialSistema
+        General.CredencialSistema = General.eCredencial.Nordelor
+        Try
+            Using F As New SaldosInicialesEdit With {.Codigo_Almacen = "1", .Anio = 2025, .Codigo_Producto = "3000100001"}
+                F.Show()
+                Assert.Equal(2D, CDec(Ctl(F, "txtCajas").EditValue))
+                Assert.Equal(48D, CDec(Ctl(F, "txtCostoTotalSoles").EditValue))
+            End Using
+        Finally
+            General.CredencialSistema = credencial
+            Ejecutar("DELETE FROM saldos_iniciales WHERE anio = 2025 AND codigo_producto = '3000100001'")
         End Try
     End Sub
 

@@ -93,6 +93,32 @@ Public Class PantallasDistribucionTests
         End Using
     End Sub
 
+    ''' <summary>Salida de Mercadería, Eliminar (answered Sí): the first of two products is deleted; a third product read after it and
+    ''' deleted in turn leaves the second one listed.</summary>
+    <Fact>
+    Public Sub Salida_de_mercaderia_elimina_solo_el_producto_elegido()
+        Dim responder As EventHandler = Sub(s, e)
+                                            For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
+                                                f.Aceptar(True)
+                                            Next
+                                        End Sub
+        Using t As New Timer With {.Interval = 200}, pantalla As New SalidaProductos
+            AddHandler t.Tick, responder
+            t.Start()
+            pantalla.Show()
+            Dim tabla = DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable)
+            Dim vista = Ctl(pantalla, "GridView2")
+            Ctl(pantalla, "busGeneral").Codigo = "1000100001"
+            Ctl(pantalla, "busGeneral").Codigo = "1000100002"
+            vista.FocusedRowHandle = 0
+            pantalla.Eliminar()
+            Ctl(pantalla, "busGeneral").Codigo = "2000100001"
+            vista.FocusedRowHandle = 1
+            pantalla.Eliminar()
+            Assert.Equal({"1000100002"}, tabla.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codigo_producto"))))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Comisiones_da_la_comision_del_vendedor_por_sus_ventas_al_contado()
         Dim BE = Venta.Nueva(10, Today, "0001", Venta.Pago("001", "01", 10))
@@ -142,6 +168,30 @@ Public Class PantallasDistribucionTests
         Finally
             General.CredencialSistema = credencial
         End Try
+    End Sub
+
+    ''' <summary>Record de Cliente (119) under the demo credential, which adds no box columns: the seller's 30 sold and 6 returned list 24 units.</summary>
+    <Fact>
+    Public Sub RecordDeClienteSinCajasListaLoVendido()
+        Const producto = "3000100001"
+        Dim vendedor As New ClienteVendedor_BE With {.Vendedor = "VENDEDOR CLIENTE", .Idpersona = 15, .Codigo_Estado = "01"}
+        ClienteVendedor_BL.Nuevo(vendedor, False)
+        For Each d In {New With {.Codigo = "001", .Cantidad = 30}, New With {.Codigo = "003", .Cantidad = 6}}
+            Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE With {.Codigo_Documento = d.Codigo, .Numero_Serie = 1, .Fecha_Documento = Today, .IdPersona = 15,
+                .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D, .IdVendedor = vendedor.Codigo_Vendedor, .Importe_Total = d.Cantidad * 5, .Detalles = New List(Of Documento_Transaccion_BE.DetalleBE) From {
+                New Documento_Transaccion_BE.DetalleBE With {.Codigo_Producto = producto, .Cantidad = d.Cantidad, .Precio_Unitario = 5, .Importe_Total = d.Cantidad * 5}}})
+        Next
+        Using principal As New Principal
+            principal.Show()
+            Dim record As RercordClientes = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "RercordClientes"))
+            Ctl(record, "deDesde").EditValue = Today
+            Ctl(record, "deHasta").EditValue = Today
+            Ctl(record, "cboVendedor").Codigo = CStr(vendedor.Codigo_Vendedor)
+            record.actualizar()
+            Terminado(Ctl(record, "BackgroundWorker1"))
+            Dim fila = DirectCast(Ctl(record, "gcComisiones").DataSource, DataTable).Select("codigo_producto = '" & producto & "'").Single()
+            Assert.Equal(24D, CDec(fila("cantidad_total")))
+        End Using
     End Sub
 
     ''' <summary>Liquidación Separaciones (116), Actualizar: the responsible's separation in the warehouse is listed with its line still to dispatch;

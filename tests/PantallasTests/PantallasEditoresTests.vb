@@ -54,6 +54,27 @@ Public Class PantallasEditoresTests
         End Try
     End Sub
 
+    ''' <summary>Serie de Documento: a new serie whose number the document already has, saved under another branch, is refused as
+    ''' repeated (a number is unique per document) and the saved one stays as it was.</summary>
+    <Fact>
+    Public Sub UnaSerieYaGrabadaEnOtraSucursalSeRechazaComoRepetida()
+        Dim serie = 5000 + CInt(Now.Ticks Mod 2000)
+        Ejecutar("INSERT INTO documento_serie (codigo_documento, numero_serie, serie, idsucursal, idempresa, numero_items) VALUES ('005', @s, 'T999', 99, 1, 10)", "@s", serie)
+        Try
+            Dim antes = Application.OpenForms.Cast(Of Form).ToList()
+            Using pantalla As New SerieDocumentoEdit
+                pantalla.Show()
+                Ctl(pantalla, "cboDocumentos").Codigo = "005"
+                Ctl(pantalla, "txtSerie").EditValue = serie
+                pantalla.Grabar()
+                Assert.Contains("El numero de serie ya existe.", Application.OpenForms.Cast(Of Form).Except(antes).Where(Function(f) f.Text = "Denegado").Select(Function(f) f.Controls.OfType(Of Label).First().Text))
+            End Using
+            Assert.Equal(10, CInt(Ejecutar("SELECT numero_items FROM documento_serie WHERE codigo_documento = '005' AND numero_serie = @s", "@s", serie)))
+        Finally
+            Ejecutar("DELETE FROM documento_serie WHERE codigo_documento = '005' AND numero_serie = @s", "@s", serie)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub UnaFaseSeGrabaConElResponsableElegidoEnLaFilaNueva()
         Dim nombre = "FASE DX " & (Now.Ticks Mod 1000000000)

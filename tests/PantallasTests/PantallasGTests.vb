@@ -255,6 +255,23 @@ Public Class PantallasGTests
         End Using
     End Sub
 
+    ''' <summary>Local (248) > Editar of a store of another company (ReposicionesLocalEdit, as ReposicionesLocal.Editar opens it) and Grabar:
+    ''' the store keeps its company (it was saved under company 1).</summary>
+    <Fact>
+    Public Sub ReposicionesLocalEditGrabaLaTiendaConSuEmpresa()
+        Dim id = CInt(Ejecutar("INSERT INTO reposicion_local (codigo, local, abreviado, idalmacen, idempresa, idsucursal, prioridad) " &
+                               "VALUES ('G2', 'TIENDA EMPRESA 2 G', 'TE2', 2, 2, 1, 1) RETURNING idlocal"))
+        Try
+            Using pantalla As New ReposicionesLocalEdit With {.idlocal = id, .flag_nuevo = False}
+                pantalla.Show()
+                pantalla.Grabar()
+            End Using
+            Assert.Equal(2, Ejecutar("SELECT idempresa FROM reposicion_local WHERE idlocal = @i", "@i", id))
+        Finally
+            Ejecutar("DELETE FROM reposicion_local WHERE idlocal = @i", "@i", id)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SolicitudesRecepcionMuestraLasLineasDeLaSolicitudYCancelaUnItem()
         Dim id = CInt(Ejecutar("INSERT INTO compras_solicitud_cabecera (numero_solicitud, fecha_solicitud, codigo_estado, flag_aprobado) VALUES (9, @f, '25', 'S') RETURNING idsolicitud", "@f", Today))

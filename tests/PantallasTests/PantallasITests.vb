@@ -151,6 +151,26 @@ Public Class PantallasITests
         End Try
     End Sub
 
+    ''' <summary>A plan line's sizes cut from S-M-L-XL to S-M in the phase grid: the dropped sizes lose their weight, so the line's 8 units
+    ''' go 4 and 4 to the sizes left (the weights of L and XL stayed and were counted: 2 each).</summary>
+    <Fact>
+    Public Sub PlaneamientoBATallasReducidasRepartenLasUnidadesEntreLasQueQuedan()
+        Dim plan = CInt(Ejecutar("INSERT INTO plan (titulo, tipo_plan, codigo_estado) VALUES ('PLAN TALLAS', 'R', '01') RETURNING idplan"))
+        Ejecutar("INSERT INTO plan_ba (idplan, fase, nombre_estilo, tallas, curva, talla1, talla2, talla3, talla4, unds_totales) VALUES (@p, 1, 'ESTILO TALLAS', 'S-M-L-XL', '1-1-1-1', 1, 1, 1, 1, 8)", "@p", plan)
+        Try
+            Using pantalla As New Planeamiento_BA With {.IdPlan = plan, .NroFase = 1, .Roles = "BRAND MANAGER BA", .EsEdicion = "S", .esImportacionDesdeExcel = "S", .tipoEdicion = "F"}
+                pantalla.Show()
+                Dim vista = Ctl(pantalla, "gvDetalle")
+                vista.FocusedRowHandle = 0
+                vista.SetFocusedRowCellValue("tallas", "S-M")
+                Assert.Equal("4|4", String.Join("|", CDec(vista.GetRowCellValue(0, "unds1")), CDec(vista.GetRowCellValue(0, "unds2"))))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM plan_ba WHERE idplan = @p", "@p", plan)
+            Ejecutar("DELETE FROM plan WHERE idplan = @p", "@p", plan)
+        End Try
+    End Sub
+
     ''' <summary>Nueva Fase of a plan from a sheet with no fase column (PlanLista hands Planeamiento_BA the imported rows): Grabar puts
     ''' the lines in the plan's new phase, which opens (issue 69 item 5: they went to phase 0 and no phase opened).</summary>
     <Fact>
@@ -202,6 +222,33 @@ Public Class PantallasITests
                                                               Ctl(f, "cboTemporada").Codigo, Ctl(f, "cboTipoCompra").Codigo)
                                       End Sub, False)
             Assert.Equal("1|S-M-L|1-2-1|2|8|915", visto)
+        Finally
+            Ejecutar("DELETE FROM plan_ba WHERE idplan = @p", "@p", plan)
+            Ejecutar("DELETE FROM plan WHERE idplan = @p", "@p", plan)
+        End Try
+    End Sub
+
+    ''' <summary>A plan line of 12 units given the curve 1-2-1 over S-M-L in ProductoBA and saved: its units go 3, 6 and 3 to the sizes
+    ''' (the curve was split only for a line of no units).</summary>
+    <Fact>
+    Public Sub PlaneamientoBACurvaDeProductoBAReparteLasUnidadesDeLaLinea()
+        Dim plan = CInt(Ejecutar("INSERT INTO plan (titulo, tipo_plan, codigo_estado) VALUES ('PLAN CURVA', 'R', '01') RETURNING idplan"))
+        Dim linea = CInt(Ejecutar("INSERT INTO plan_ba (idplan, fase, nombre_estilo, tallas, unds_totales, idcategoria, idlinea, idsublinea) VALUES (@p, 1, 'ESTILO CURVA', 'S-M-L', 12, 1, 1, 1) " &
+                                  "RETURNING idplan_ba", "@p", plan))
+        Try
+            EnProductoBA(plan, linea, Sub(f)
+                                          Ctl(f, "cboTemporada").Codigo = "8"
+                                          Ctl(f, "cbMarca").EditValue = 1
+                                          Ctl(f, "cbTallas").EditValue = "S-M-L"
+                                          Ctl(f, "txtCurva").EditValue = "1-2-1"
+                                          Ctl(f, "cboProveedor").Codigo = "2"
+                                          Ctl(f, "cboHecho").Codigo = "896"
+                                          Ctl(f, "cboTipoCompra").Codigo = "915"
+                                          If CStr(Ctl(f, "txtSecuencia").EditValue) = "" Then Ctl(f, "txtSecuencia").EditValue = "001"
+                                          Ctl(f, "btnGrabar").PerformClick()
+                                      End Sub, True)
+            Assert.Equal("3|6|3", CStr(Ejecutar("SELECT CAST(CAST(unds1 AS int) AS varchar) || '|' || CAST(CAST(unds2 AS int) AS varchar) || '|' || CAST(CAST(unds3 AS int) AS varchar) " &
+                                                "FROM plan_ba WHERE idplan_ba = @l", "@l", linea)))
         Finally
             Ejecutar("DELETE FROM plan_ba WHERE idplan = @p", "@p", plan)
             Ejecutar("DELETE FROM plan WHERE idplan = @p", "@p", plan)

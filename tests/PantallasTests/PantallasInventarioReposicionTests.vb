@@ -349,14 +349,28 @@ Public Class PantallasInventarioReposicionTests
         Assert.Equal("2 1 1 12 10", Reposicion(1, p, New ReposicionesImportar))
     End Sub
 
+    ''' <summary>Transferencias, Nuevo, type 1: a sheet asking p for the store 001 from the CD (12) and from another store (5) gives a transfer
+    ''' from each origin with its own line (each had the lines of both, 17).</summary>
+    <Fact>
+    Public Sub TransferenciasDeDosOrigenesLlevaCadaUnaSuLinea()
+        Dim p = Producto(Today.AddDays(-1)), origen = "I" & (Now.Ticks Mod 100000000)
+        Ejecutar("INSERT INTO reposicion_local (codigo, local, abreviado, idalmacen, idempresa, idsucursal) VALUES (@c, @c, @c, 2, 1, 1)", "@c", origen)
+        Try
+            Assert.Equal("2 1 1 12 10;2 2 1 5 0", String.Join(";", Reposicion(1, p, New ReposicionesImportar, origen).Split(";"c).OrderBy(Function(l) l)))
+        Finally
+            Ejecutar("DELETE FROM reposicion_local WHERE codigo = @c", "@c", origen)
+        End Try
+    End Sub
+
     ''' <summary>The CD (999) asks 12 of p for the store 001 in the screen's template, imported and processed as a transfer of the type given
     ''' in Importar Reposiciones, or in the screen given (Transferencias, whose template adds caja and trf. origen);
     ''' the transfers of p written: local, origin warehouse, type, quantity asked and assigned.</summary>
-    Private Shared Function Reposicion(tipo As Integer, p As String, Optional Transferencias As Form = Nothing) As String
+    Private Shared Function Reposicion(tipo As Integer, p As String, Optional Transferencias As Form = Nothing, Optional OtroOrigen As String = Nothing) As String
         Dim hoja = IO.Path.Combine(IO.Path.GetTempPath(), p & ".xlsx")
         Dim plantilla As New DataTable
         For Each c In {"Local Origen", "Local Destino", "sku", "cantidad", "caja", "trf. origen"}.Take(If(Transferencias Is Nothing, 4, 6)) : plantilla.Columns.Add(c) : Next
         plantilla.Rows.Add({"999", "001", p, "12", "1", Nothing}.Take(plantilla.Columns.Count).ToArray())
+        If OtroOrigen IsNot Nothing Then plantilla.Rows.Add({OtroOrigen, "001", p, "5", "1", Nothing}.Take(plantilla.Columns.Count).ToArray())   ' 5 more from another store
         Using g As New DevExpress.XtraGrid.GridControl With {.MainView = New DevExpress.XtraGrid.Views.Grid.GridView, .DataSource = plantilla}
             g.ExportToXlsx(hoja)
         End Using
@@ -488,6 +502,56 @@ Public Class PantallasInventarioReposicionTests
             Assert.Equal("7750000000011", CStr(CType(Ctl(pantalla, "gcDespachos").DataSource, DataTable).Rows(0)("codigo_barras")))
         End Using
         Call New Despachos_BL().eliminar(despacho.Codigo_despacho)
+    End Sub
+
+    ''' <summary>A dispatch reopened (PrepararDespachoEdit), its quantity box emptied and its line's product scanned again: the line
+    ''' counts one more (the empty box was compared with 0 as well, which threw).</summary>
+    <Fact>
+    Public Sub DespachoConCantidadVaciaSumaUnoAlProductoRepetido()
+        Dim despacho As New Despachos_BE With {.Fecha = Now, .Glosa = "CANTIDAD VACIA", .Detalles = New List(Of Despachos_BE.DetelleBE) From {
+            New Despachos_BE.DetelleBE With {.Codigo_producto = "1000100001", .Cantidad = 1}}}
+        Assert.True(New Despachos_BL().nuevo(despacho))
+        Try
+            Using pantalla As New PrepararDespachoEdit With {.Iddespacho = despacho.Codigo_despacho}
+                pantalla.Show()
+                Ctl(pantalla, "txtCantidad").EditValue = ""
+                Ctl(pantalla, "cboProducto").Codigo = "1000100001"
+                Assert.Equal(2D, CDec(CType(Ctl(pantalla, "gcDespachos").DataSource, DataTable).Rows(0)("cantidad")))
+            End Using
+        Finally
+            Call New Despachos_BL().eliminar(despacho.Codigo_despacho)
+        End Try
+    End Sub
+
+    ''' <summary>Separaciones (SeparacionesEdit), a new one: Agregar of a product picked with 2 in the product list, and Agregar of the same product
+    ''' again with 2, leaves one line of the product with 4.</summary>
+    <Fact>
+    Public Sub UnProductoAgregadoDosVecesAUnaSeparacionSumaLasCantidades()
+        Const codigo = "3000100001"
+        Using t As New Timer With {.Interval = 200}
+            ' the product list of each Agregar: the product searched, ticked with 2 and accepted
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of ProductosInvetarios).Where(Function(x) x.Visible).ToList()
+                                       Dim tb = TryCast(Ctl(f, "gcProductos").DataSource, DataTable)
+                                       If tb Is Nothing OrElse tb.Select("codigo_producto = '" & codigo & "'").Length = 0 Then
+                                           If CStr(Ctl(f, "txtFlitro").EditValue) <> codigo Then Ctl(f, "txtFlitro").EditValue = codigo : f.Actualizar()
+                                           Continue For
+                                       End If
+                                       tb.Select("codigo_producto = '" & codigo & "'")(0)("ok") = True
+                                       tb.Select("codigo_producto = '" & codigo & "'")(0)("cantidad") = 2D
+                                       f.Grabar()
+                                   Next
+                               End Sub
+            t.Start()
+            Using pantalla As New SeparacionesEdit
+                pantalla.Show()
+                Ctl(pantalla, "cboAlmacen").EditValue = 1
+                pantalla.producto()
+                pantalla.producto()
+                Dim lineas = DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & codigo & "'")
+                Assert.Equal(4D, CDec(lineas.Single()("cantidad")))
+            End Using
+        End Using
     End Sub
 
     ''' <summary>MaestroRepo's Clonar Tienda gives the source store's set-up to the stores ticked for the brand, not to a store of another

@@ -169,6 +169,20 @@ Public Class PantallasOtrasTests
         End Try
     End Sub
 
+    ''' <summary>A new Fenmedex product's Eliminar of the prices tab with no price in the list does nothing (it threw on the missing focused row), and
+    ''' the Eliminar Item of the characteristics tab lies within its page.</summary>
+    <Fact>
+    Public Sub ProductoFenmedexEliminarSinPrecioNoFallaYSuEliminarItemSeVe()
+        Using pantalla As New Producto_PT_Edit_fenmedex
+            pantalla.Id_Registro = ""
+            pantalla.Show()
+            Ctl(pantalla, "XtraTabControl1").SelectedTabPage = Ctl(pantalla, "XtraTabPage4")
+            Ctl(pantalla, "btnEliminar").PerformClick()
+            Dim boton As Control = Ctl(pantalla, "btnEliminaCaracteristica")
+            Assert.True(boton.Bottom <= boton.Parent.ClientSize.Height)
+        End Using
+    End Sub
+
     ''' <summary>A fabric's data in a fabric editor: TELAS, TEJIDO PLANO, JERSEY, unit 01, brand 1, season VERANO.</summary>
     Private Shared Sub DatosDeTela(pantalla As Form)
         For Each d In {("cbCategoria", CObj(3)), ("cbLinea", 1), ("cbSubLinea", 1), ("cbUnidadMedida", "01"), ("cbMarca", 1)}
@@ -209,6 +223,18 @@ Public Class PantallasOtrasTests
             Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", "@c", If(cod, ""))
             Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", If(cod, ""))
         End Try
+    End Sub
+
+    ''' <summary>A new finished product with no season: choosing a brand and then another gives the parent code of the second brand alone (the
+    ''' first brand's abbreviation stayed in front).</summary>
+    <Fact>
+    Public Sub ProductoTerminadoEditSinTemporadaTomaSoloLaUltimaMarca()
+        Using pantalla As New ProductoTerminadoEdit
+            pantalla.Show()
+            Ctl(pantalla, "cbMarca").EditValue = 1
+            Ctl(pantalla, "cbMarca").EditValue = 2
+            Assert.Equal("GEN", CStr(Ctl(pantalla, "txtPadre").EditValue))
+        End Using
     End Sub
 
     ''' <summary>GeneraDocMasivos (66) lists the approved order and invoices it in two parts at its lines' prices, which hold IGV (flag N, as

@@ -98,6 +98,47 @@ Public Class MenuPrincipalTests
         End Using
     End Sub
 
+    ''' <summary>Parámetros Tributarios (412): Nuevo opens the period's editor (SysParametrosEdit), not another copy of the list.</summary>
+    <Fact>
+    Public Sub NuevoDeParametrosTributariosAbreSuEditor()
+        Dim abiertos As New List(Of String)
+        Using principal As New Principal, reloj As New Timer With {.Interval = 300}
+            principal.Show()
+            Dim lista As Form = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "SysParametros"))
+            AddHandler reloj.Tick,
+                Sub()
+                    Dim dialogo = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                    If dialogo Is Nothing Then Return
+                    abiertos.Add(dialogo.GetType().Name)
+                    dialogo.Close()
+                End Sub
+            Dim limite = Now.AddSeconds(60)
+            Do Until Boton(lista, "btnNuevo").Enabled OrElse Now > limite   ' the list has loaded
+                Application.DoEvents()
+            Loop
+            reloj.Start()
+            Boton(lista, "btnNuevo").PerformClick()
+            reloj.Stop()
+            Assert.Equal({"SysParametrosEdit"}, abiertos)
+        End Using
+    End Sub
+
+    ''' <summary>Tipo Despacho (224) from its menu row, where no screen is handed to it: Aceptar on the option chosen opens nothing and does not fail.</summary>
+    <Fact>
+    Public Sub TipoDespachoSinPantallaElegidaNoFallaAlAceptar()
+        Using principal As New Principal
+            principal.Show()
+            Dim tipo As Form = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "TipoDespacho"))
+            Boton(tipo, "btnAceptar").PerformClick()
+            Assert.False(tipo.IsDisposed)
+        End Using
+    End Sub
+
+    ''' <summary>The screen's bar button of the name.</summary>
+    Private Function Boton(pantalla As Form, nombre As String) As Object
+        Return pantalla.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(pantalla)
+    End Function
+
     ''' <summary>Opens the screen of the menu row of the form, answering the list it asks for (Principal.Elegir): the action on the list's
     ''' grid view, then the button.</summary>
     Private Function AbrirEligiendo(principal As Principal, formulario As String, boton As String, Optional elegir As Action(Of Object) = Nothing) As Form
