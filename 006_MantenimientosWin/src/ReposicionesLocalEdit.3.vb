@@ -581,12 +581,9 @@ Partial Public Class ReposicionesLocalEdit
                     End Select
 
 
-                    ' After a Sunday the gap is simply the next day's code, e.g. D then M gives 2.
-                    If (vd1 = 7) Then
-                        nuevod1 = vd1 - vd2
-                    Else
-                        nuevod1 = vd1 - vd2
-                    End If
+                    ' After a Sunday the forward gap below gives the next day's code, e.g. D then M
+                    ' gives 2.
+                    nuevod1 = vd1 - vd2
 
                     ' Forward gap within a 7-day cycle. L then J: 1 - 4 = -3, so 3. J then L: 4 -
                     ' 1 = 3, so 7 - 3 = 4. The same day twice gives 0, so 7.
