@@ -221,63 +221,35 @@ Partial Public Class ProductoBA
 
             ' Rows of the same style are found by the original name; line is matched by its
             ' original value. Single quotes in the name are doubled inside the filter.
-            If EstiloOriginal = txtNombreProducto.EditValue Then
-                For Each itemCodigo As DataRow In TBCodigos.Select("idtemporada=" & cboTemporada.Codigo & " and idcategoria=" & cbCategoria.EditValue & " and idlinea=" & LineaOriginal & " and nombre_estilo='" & (EstiloOriginal & "").Replace("'", "''") & "'")
+            For Each itemCodigo As DataRow In TBCodigos.Select("idtemporada=" & cboTemporada.Codigo & " and idcategoria=" & cbCategoria.EditValue & " and idlinea=" & LineaOriginal & " and nombre_estilo='" & (EstiloOriginal & "").Replace("'", "''") & "'")
 
-                    ' When the parent already ends with the sequence it is kept, otherwise the
-                    ' sequence is added, e.g. "AB1002" with "002" stays "AB1002". A parent shorter
-                    ' than three characters makes Substring throw.
-                    itemCodigo("codigo_padre") = IIf(txtPadre.EditValue.ToString.Substring(txtPadre.EditValue.ToString.Length - 3, 3) = txtSecuencia.EditValue, txtPadre.EditValue, txtPadre.EditValue & txtSecuencia.EditValue)
-
-
-                    ' Only the fields below spread to matching rows; brand, collection, sizes and
-                    ' the rest keep their own values.
-                    itemCodigo("idlinea") = drowEdit("idlinea")
-                    itemCodigo("linea") = drowEdit("linea")
-
-                    itemCodigo("idsublinea") = drowEdit("idsublinea")
-                    itemCodigo("sublinea") = drowEdit("sublinea")
-
-                    itemCodigo("idproveedor") = drowEdit("idproveedor")
-                    itemCodigo("proveedor") = drowEdit("proveedor")
-
-                    itemCodigo("subcategoria") = drowEdit("subcategoria")
-                    itemCodigo("idsubcategoria") = drowEdit("idsubcategoria")
-
-                    itemCodigo("idmaterial") = drowEdit("idmaterial")
-                    itemCodigo("material") = drowEdit("material")
-
-                    itemCodigo("nombre_estilo") = drowEdit("nombre_estilo")
-                    itemCodigo("pvp") = drowEdit("pvp")
-
-                Next
-
-            Else
-                For Each itemCodigo As DataRow In TBCodigos.Select("idtemporada=" & cboTemporada.Codigo & " and idcategoria=" & cbCategoria.EditValue & " and idlinea=" & LineaOriginal & " and nombre_estilo='" & (EstiloOriginal & "").Replace("'", "''") & "'")
-
-                    itemCodigo("codigo_padre") = IIf(txtPadre.EditValue.ToString.Substring(txtPadre.EditValue.ToString.Length - 3, 3) = txtSecuencia.EditValue, txtPadre.EditValue, txtPadre.EditValue & txtSecuencia.EditValue)
+                ' When the parent already ends with the sequence it is kept, otherwise the
+                ' sequence is added, e.g. "AB1002" with "002" stays "AB1002". A parent shorter
+                ' than three characters makes Substring throw.
+                itemCodigo("codigo_padre") = IIf(txtPadre.EditValue.ToString.Substring(txtPadre.EditValue.ToString.Length - 3, 3) = txtSecuencia.EditValue, txtPadre.EditValue, txtPadre.EditValue & txtSecuencia.EditValue)
 
 
-                    itemCodigo("idlinea") = drowEdit("idlinea")
-                    itemCodigo("linea") = drowEdit("linea")
+                ' Only the fields below spread to matching rows; brand, collection, sizes and
+                ' the rest keep their own values.
+                itemCodigo("idlinea") = drowEdit("idlinea")
+                itemCodigo("linea") = drowEdit("linea")
 
-                    itemCodigo("idsublinea") = drowEdit("idsublinea")
-                    itemCodigo("sublinea") = drowEdit("sublinea")
+                itemCodigo("idsublinea") = drowEdit("idsublinea")
+                itemCodigo("sublinea") = drowEdit("sublinea")
 
-                    itemCodigo("idproveedor") = drowEdit("idproveedor")
-                    itemCodigo("proveedor") = drowEdit("proveedor")
+                itemCodigo("idproveedor") = drowEdit("idproveedor")
+                itemCodigo("proveedor") = drowEdit("proveedor")
 
-                    itemCodigo("subcategoria") = drowEdit("subcategoria")
-                    itemCodigo("idsubcategoria") = drowEdit("idsubcategoria")
+                itemCodigo("subcategoria") = drowEdit("subcategoria")
+                itemCodigo("idsubcategoria") = drowEdit("idsubcategoria")
 
-                    itemCodigo("idmaterial") = drowEdit("idmaterial")
-                    itemCodigo("material") = drowEdit("material")
+                itemCodigo("idmaterial") = drowEdit("idmaterial")
+                itemCodigo("material") = drowEdit("material")
 
-                    itemCodigo("nombre_estilo") = drowEdit("nombre_estilo")
-                    itemCodigo("pvp") = drowEdit("pvp")
+                itemCodigo("nombre_estilo") = drowEdit("nombre_estilo")
+                itemCodigo("pvp") = drowEdit("pvp")
 
-                Next
-            End If
+            Next
 
 
             ' When the original colour is still checked the edited row takes it back, so the check
