@@ -64,11 +64,9 @@ Public Class PrivilegiosAlmacen
     End Sub
     Public Sub Exportar()
         If gcPrivilegios.Visible Then
-            ' GetTempFileName creates an empty file, removed once its name is taken. The suffix
-            ' gives a second name ending in .xls, so the file opens by its extension.
-            Dim tempFile As String = My.Computer.FileSystem.GetTempFileName.ToString()
-            My.Computer.FileSystem.DeleteFile(tempFile)
-            Dim path As String = tempFile + "_PrivilegiosAlmscenes.xls"
+            ' A random name in the temp folder, no file created before the export. The suffix
+            ' ends the name in .xls, so the file opens by its extension.
+            Dim path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "_PrivilegiosAlmscenes.xls"
             gvPrivilegios.ExportToXls(path)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Process.Start(path)

@@ -100,11 +100,9 @@ Public Class Promociones
     Public Sub exportar()
         Dim _temp_archivo As String
         Dim myFiles As String
-        ' GetTempFileName gives a unique path. The suffix makes the final path differ from the
-        ' file it creates and ends it in .xls, so the shell opens it with the spreadsheet program.
-        Dim _temp_base As String = My.Computer.FileSystem.GetTempFileName().ToString()
-        _temp_archivo = _temp_base & "_datos.xls"
-        System.IO.File.Delete(_temp_base)
+        ' A random name in the temp folder gives a unique path, and the suffix ends it in .xls,
+        ' so the shell opens it with the spreadsheet program.
+        _temp_archivo = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_datos.xls"
         myFiles = _temp_archivo
         gvPrincipal.ExportToXls(myFiles)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)

@@ -168,12 +168,10 @@ Public Class ReposicionesImportarParametros
             If ed.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' The layout goes through a temporary .xml file because it is stored as text in
                 ' PBE.Archivo.
-                Dim tmp As String = My.Computer.FileSystem.GetTempFileName
-                Dim fi As String = tmp & ".xml"
+                Dim fi As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & ".xml"
                 PivotGridControl1.SaveLayoutToXml(fi)
                 PBE.Archivo = System.IO.File.ReadAllText(fi)
                 System.IO.File.Delete(fi)
-                System.IO.File.Delete(tmp)
                 If BLPlantillas.Agregar(PBE) Then
                     AlertControl1.Show(Me, "Grabado", "Se Grabo la Vista Actual", My.Resources.ok)
                     CargaPlantillas()

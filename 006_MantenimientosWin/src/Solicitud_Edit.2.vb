@@ -346,11 +346,9 @@ Partial Public Class Solicitud_Edit
 
     Public Sub Exportar()
         Dim archivo As String
-        ' GetTempFileName creates an empty .tmp file. Appending a suffix gives a separate .xls
-        ' path in the temp folder, and the export is written there.
-        Dim temporal As String = My.Computer.FileSystem.GetTempFileName().ToString
-        archivo = temporal + "_Detalle_Solicitud" & ".xls"
-        My.Computer.FileSystem.DeleteFile(temporal)
+        ' A random name plus a suffix gives an .xls path in the temp folder, and the export is
+        ' written there.
+        archivo = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "_Detalle_Solicitud" & ".xls"
         gvSolicitud.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with the program Windows associates with .xls.

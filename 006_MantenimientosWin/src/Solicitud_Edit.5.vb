@@ -312,10 +312,8 @@ Partial Public Class Solicitud_Edit
             Dataset.Tables(0).AcceptChanges()
             Dim frm As New Reportes.Win.Rpt_Solicitud
 
-            ' The extension is appended to the temporary name, so WriteAllText writes to a
-            ' different path than the file GetTempFileName created.
-            Dim tempBase As String = My.Computer.FileSystem.GetTempFileName()
-            Dim path As String = tempBase & "_repx"
+            ' A random name in the temp folder; no file exists there until WriteAllText.
+            Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName()) & "_repx"
             Dim plantilla As String = ""
 
             plantilla = Plantilla_BL.traerPlantilla(5003, "S")
@@ -323,14 +321,12 @@ Partial Public Class Solicitud_Edit
             ' before any preview.
             If plantilla = "" Then
                 AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
-                IO.File.Delete(tempBase)
                 Return
             End If
             IO.File.WriteAllText(path, plantilla)
 
             frm.LoadLayout(path)
             IO.File.Delete(path)
-            IO.File.Delete(tempBase)
             frm.SqlConnection1.ConnectionString = General.Conexion()
             frm.DataSource = Dataset
             frm.ShowPreview()

@@ -168,10 +168,8 @@ Partial Public Class SolicitudesRecepcion_xxx
         Dim ruta As String
         ' The name ends in .xls so that Process.Start opens the file with the program registered
         ' for that extension.
-        Dim rutaBase As String = My.Computer.FileSystem.GetTempFileName.ToString
-        ruta = rutaBase & "_Solicitudes_Aprobadas.xls"
+        ruta = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_Solicitudes_Aprobadas.xls"
         BandedGridView1.ExportToXls(ruta)
-        My.Computer.FileSystem.DeleteFile(rutaBase)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(ruta)
     End Sub
