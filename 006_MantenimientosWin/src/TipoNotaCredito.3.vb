@@ -235,7 +235,7 @@ Partial Public Class TipoNotaCredito
         ' On the first run Msje_Error is Nothing, which VB's <> treats as equal to "", so the
         ' success branch runs. It is cleared afterwards so the next batch starts without an error.
         If Msje_Error <> "" Then
-            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", "", My.Resources.problema)
+            AlertControl1.Show(Me, "Error", Msje_Error, "", My.Resources.problema)
             Msje_Error = ""
         Else
             AlertControl1.Show(Me, "Éxito", "Se procesaron todos los documentos.", "", My.Resources.accept)
