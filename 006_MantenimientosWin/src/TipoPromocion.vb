@@ -71,7 +71,7 @@ Public Class TipoPromocion
     Public Sub anular()
 
         ' Rows already in state "05" are not voided again.
-        If Me.gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
+        If Me.gvPrincipal.GetFocusedRowCellValue("idtipo_promocion") <> Nothing AndAlso Me.gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
             Dim F As New Mensaje_Confirmacion
             F.Titulo = "Pregunta"
             F.Mensaje = "¿Esta seguro de anular el Tipo de Promoción " & Me.gvPrincipal.GetFocusedRowCellValue("idtipo_promocion") & "?"
