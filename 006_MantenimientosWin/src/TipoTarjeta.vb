@@ -92,6 +92,7 @@ Public Class TipoTarjeta
     Private Sub btnEliminar_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEliminar.ItemClick
         If Val(gvTarjeta.GetFocusedRowCellValue("idtipotarjeta")) > 0 Then
             BLTarjeta.anular(CInt(gvTarjeta.GetFocusedRowCellValue("idtipotarjeta")), CInt(gvTarjeta.GetFocusedRowCellValue("idauditoria")))
+            actualizar()
         End If
     End Sub
 
