@@ -14,6 +14,7 @@ Public Class MarcasVehiculo
     Sub nuevo()
         Dim ME_nuevo As New MarcasVehiculoEdit
         ME_nuevo.ShowDialog()
+        ME_nuevo.Dispose()
         ' The list is reloaded after the dialog closes, whether or not anything was saved.
         actualizar()
     End Sub
@@ -24,6 +25,7 @@ Public Class MarcasVehiculo
             Dim ME_editar As New MarcasVehiculoEdit
             ME_editar.Id = gvPrincipal.GetFocusedRowCellValue("IDMARCA_VEHICULO")
             ME_editar.ShowDialog()
+            ME_editar.Dispose()
 
             actualizar()
         End If

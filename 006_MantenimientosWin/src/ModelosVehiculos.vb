@@ -10,6 +10,7 @@ Public Class ModelosVehiculos
     Public Sub nuevo()
         Dim objMarca As New ModelosVehiculoEdit
         objMarca.ShowDialog()
+        objMarca.Dispose()
         ' Reloads after the dialog closes whatever the user did there, so the grid shows any saved
         ' change.
         actualizar()
@@ -22,6 +23,7 @@ Public Class ModelosVehiculos
         Dim objMarca As New ModelosVehiculoEdit()
         objMarca.Id = gvPrincipal.GetFocusedRowCellValue("IDMODELO_VEHICULO")
         objMarca.ShowDialog()
+        objMarca.Dispose()
 
         actualizar()
 

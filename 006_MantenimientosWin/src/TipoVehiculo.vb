@@ -15,6 +15,7 @@ Public Class TipoVehiculo
     Public Sub nuevo()
         Dim frm As New TipoVehiculoEdit()
         frm.ShowDialog()
+        frm.Dispose()
         ' The list reloads after the dialog closes, whether or not anything was saved.
         actualizar()
     End Sub
@@ -25,6 +26,7 @@ Public Class TipoVehiculo
             Dim frm As New TipoVehiculoEdit
             frm.Id = gvPrincipal.GetFocusedRowCellValue("IDTIPO_VEHICULO")
             frm.ShowDialog()
+            frm.Dispose()
             actualizar()
         End If
     End Sub
