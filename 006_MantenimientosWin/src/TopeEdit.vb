@@ -55,10 +55,10 @@ Public Class TopeEdit
                 Exit Sub
             End If
 
-            ' Edit mode: a stored warehouse and product skips the duplicate check, since the
-            ' record being edited already exists. A Nothing product code compares equal to ""
-            ' here, so it counts as new.
-            If Idalmacen > 0 And Codigo_producto <> "" Then
+            ' Edit mode: a stored warehouse and product that still match the combos skip the
+            ' duplicate check, since the record being edited already exists. A Nothing product
+            ' code compares equal to "" here, so it counts as new.
+            If Idalmacen > 0 And Codigo_producto <> "" And CInt(cboAlmacenes.Codigo) = Idalmacen And cboProductos.Codigo = Codigo_producto Then
 
             Else
                 Dim resultado As New Hashtable
