@@ -99,13 +99,13 @@ Public Class AnalisisEncuesta
                     TBPresentaciones = Unidad_Medida_BL.ListaDetalles(dr("codigo_unimed"))
 
                     If TBPresentaciones.Rows.Count > 0 Then
-                        ' Only non-default presentations count. cajas adds up every quotient, but
-                        ' botellas keeps only the remainder from the last one. For example,
+                        ' Only non-default presentations count, and cajas and botellas both take
+                        ' the last one. For example,
                         ' cantidad 30 with factor 12 gives 2.5, which Fix cuts to 2 cajas, and 30
                         ' Mod 12 leaves 6 botellas.
                         For Each dr_pre As DataRow In TBPresentaciones.Rows
                             If dr_pre("flag_predeterminado") <> "S" Then
-                                cajas += (dr("cantidad") / dr_pre("factor_alm_multiplica_por"))
+                                cajas = (dr("cantidad") / dr_pre("factor_alm_multiplica_por"))
                                 botellas = (dr("cantidad") Mod dr_pre("factor_alm_multiplica_por"))
                             End If
                         Next

@@ -207,15 +207,14 @@ Public Class AnalisisStock
                         tbdetalles = Unidad_Medida_BL.ListaDetalles(row("codigo_unimed"))
                         If tbdetalles.Rows.Count > 0 Then
                             For Each rowdetalle As DataRow In tbdetalles.Rows
-                                ' Rows flagged "S" in flag_predeterminado are skipped. Every other
-                                ' detail row adds stock/factor to cajas, and botellas keeps only
-                                ' the remainder from the last such row. Example: stock 27 with
-                                ' factor 12 gives cajas 2.25 and botellas 3.
+                                ' Rows flagged "S" in flag_predeterminado are skipped. cajas and
+                                ' botellas both take the last other detail row's factor. Example:
+                                ' stock 27 with factor 12 gives cajas 2.25 and botellas 3.
                                 If rowdetalle.Item("flag_predeterminado") <> "S" Then
                                     ' A factor of 0 makes the Decimal division throw. The Catch
                                     ' then stores the message in Msje_Error, and the grid keeps
                                     ' its old data.
-                                    cajas += row.Item("stock_fecha") / rowdetalle.Item("factor_alm_multiplica_por")
+                                    cajas = row.Item("stock_fecha") / rowdetalle.Item("factor_alm_multiplica_por")
                                     botellas = row.Item("stock_fecha") Mod rowdetalle.Item("factor_alm_multiplica_por")
                                 End If
                             Next

@@ -69,34 +69,31 @@ Public Class Comisiones
                         TBPresentaciones = Unidad_Medida_BL.ListaDetalles(r("codigo_unimed"))
                         If TBPresentaciones.Rows.Count > 0 Then
                             For Each RP As DataRow In TBPresentaciones.Rows
-                                ' Only non-default presentations count. Boxes add up over every
-                                ' such presentation, while bottles keep the remainder from the
-                                ' last presentation only.
+                                ' Only non-default presentations count, and boxes and bottles
+                                ' both take the last such presentation.
                                 If RP("flag_predeterminado") <> "S" Then
                                     If Not IsDBNull(r("cantidad_contado")) Then
                                         ' The / operator divides as floating point and Mod keeps
                                         ' the remainder. For 50 units with a factor of 12, boxes
-                                        ' grow by 4.1667 and bottles become 2.
-                                        contado_cajas += r("cantidad_contado") / RP("factor_alm_multiplica_por")
+                                        ' become 4.1667 and bottles 2.
+                                        contado_cajas = r("cantidad_contado") / RP("factor_alm_multiplica_por")
                                         contado_botellas = r("cantidad_contado") Mod RP("factor_alm_multiplica_por")
                                     End If
                                     If Not IsDBNull(r("cantidad_credito")) Then
-                                        credito_cajas += r("cantidad_credito") / RP("factor_alm_multiplica_por")
+                                        credito_cajas = r("cantidad_credito") / RP("factor_alm_multiplica_por")
                                         credito_botellas = r("cantidad_credito") Mod RP("factor_alm_multiplica_por")
                                     End If
                                     If Not IsDBNull(r("cantidad_promocion")) Then
-                                        promocion_cajas += r("cantidad_promocion") / RP("factor_alm_multiplica_por")
+                                        promocion_cajas = r("cantidad_promocion") / RP("factor_alm_multiplica_por")
                                         promocion_botellas = r("cantidad_promocion") Mod RP("factor_alm_multiplica_por")
                                     End If
                                     If Not IsDBNull(r("cantidad_total")) Then
-                                        total_cajas += r("cantidad_total") / RP("factor_alm_multiplica_por")
+                                        total_cajas = r("cantidad_total") / RP("factor_alm_multiplica_por")
                                         total_botellas = r("cantidad_total") Mod RP("factor_alm_multiplica_por")
                                     End If
                                 End If
                             Next
-                            ' Fix truncates after the loop, so the fractional boxes from all
-                            ' presentations are added before being cut. For example, 4.1667
-                            ' becomes 4.
+                            ' Fix truncates after the loop. For example, 4.1667 becomes 4.
                             r("contado_cajas") = Fix(contado_cajas)
                             r("contado_botellas") = contado_botellas
                             r("credito_cajas") = Fix(credito_cajas)

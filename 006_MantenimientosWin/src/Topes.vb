@@ -95,7 +95,7 @@ Public Class Topes
                               BarItemVisibility.Always, BarItemVisibility.Never)
             btnEliminar.Visibility = IIf(TelviZo.BusinessLogic.UsuarioBL.EsAccesible( _
                           TelviZo.BusinessEntities.General.ePrograma.MantenimientoProducto,
-                          TelviZo.BusinessEntities.Definiciones.eTipoAcceso.Exportacion),
+                          TelviZo.BusinessEntities.Definiciones.eTipoAcceso.Eliminar),
                           BarItemVisibility.Always, BarItemVisibility.Never)
 
 
@@ -229,9 +229,9 @@ Public Class Topes
                     If tbBuscar.Rows.Count > 0 Then
                         For Each rowBuscar As DataRow In tbBuscar.Rows
                             If rowBuscar.Item("flag_predeterminado") <> "S" Then
-                                ' Boxes add up over every non-default conversion row, while
-                                ' botellas keeps only the last row's remainder.
-                                cajas += row.Item("stock_fecha") / rowBuscar.Item("factor_alm_multiplica_por")
+                                ' Boxes and botellas both take the last non-default
+                                ' conversion row's factor.
+                                cajas = row.Item("stock_fecha") / rowBuscar.Item("factor_alm_multiplica_por")
                                 botellas = row.Item("stock_fecha") Mod rowBuscar.Item("factor_alm_multiplica_por")
                             End If
                         Next
