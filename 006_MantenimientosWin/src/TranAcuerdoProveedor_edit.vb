@@ -107,6 +107,7 @@ Public Class TranAcuerdoProveedor_edit
         ' A new agreement needs the schema built by hand. Every column rejects DBNull, so each new
         ' row must fill all seven fields.
         If Id_Registro = 0 Then
+            If tb.Columns.Count = 0 Then
 
             Dim colCodProducto As DataColumn = New DataColumn
             colCodProducto.DataType = Type.GetType("System.String")
@@ -157,6 +158,7 @@ Public Class TranAcuerdoProveedor_edit
             colLetTime.Caption = "Let Time"
             colLetTime.ColumnName = "let_time"
             tb.Columns.Add(colLetTime)
+            End If
 
             grdAcuerdos.DataSource = tb
             GridView1.BestFitColumns()
@@ -193,6 +195,7 @@ Public Class TranAcuerdoProveedor_edit
         guardar()
     End Sub
     Sub guardar()
+        If validaCabecera() = False Then Exit Sub
         Dim msg As New Mensaje_Confirmacion
         msg.Titulo = "Orden de Compra"
         msg.Mensaje = "¿Desea Grabar el Acuerdo?"
