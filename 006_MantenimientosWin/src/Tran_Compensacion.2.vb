@@ -227,6 +227,7 @@ Partial Public Class Tran_Compensacion
 
             BE_Vou.Detalles = list_Detalles
         Catch ex As Exception
+            Msje_Error = ex.Message
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
@@ -247,6 +248,7 @@ Partial Public Class Tran_Compensacion
 
                     'Graba Ajuste
                     Grabar_Voucher(r("idcompensacion"), r("fecha"), r("glosa"))
+                    If Msje_Error <> "" Then Exit For
                     ' The voucher must be built just before this call, because BE_Vou still holds
                     ' the previous row's entry.
                     Compensacion_BL.Contabiliza(r("idcompensacion"), r("idauditoria"), BE_Vou, r("codigo_estado"))

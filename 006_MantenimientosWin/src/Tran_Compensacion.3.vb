@@ -82,7 +82,9 @@ Partial Public Class Tran_Compensacion
 
                             ' This runs before Cambio_Periodo, which receives BE_Vou, so keep this
                             ' order.
+                            Msje_Error = ""
                             Grabar_Voucher(BandedGridView2.GetFocusedRowCellValue("idcompensacion"), c.Fecha, c.Obs)
+                            If Msje_Error <> "" Then Exit Sub
 
                             If Compensacion_BL.Cambio_Periodo(BandedGridView2.GetFocusedRowCellValue("idcompensacion"),
                              BandedGridView2.GetFocusedRowCellValue("idauditoria"),
