@@ -58,7 +58,7 @@ Partial Public Class Tran_Compensacion
                     Exit Sub
                 End If
 
-                Dim c As New Tran_Periodo
+                Using c As New Tran_Periodo
                 c.Anio_Contable = CDate(BandedGridView2.GetFocusedRowCellValue("fecha")).Year
                 c.Mes_Contable = CDate(BandedGridView2.GetFocusedRowCellValue("fecha")).Month
                 c.Codigo_Libro = ConfigurationManager.AppSettings("codigo_libro_compensacion")
@@ -70,7 +70,7 @@ Partial Public Class Tran_Compensacion
                 ' Tag "1" means the period dialog was accepted. Any other value ends the move
                 ' silently.
                 If c.Tag = "1" Then
-                    Dim _Msg As New Mensaje_Confirmacion
+                    Using _Msg As New Mensaje_Confirmacion
                     _Msg.Titulo = "Cambio de Periodo"
                     _Msg.Mensaje = "¿Desea cambiar de periodo la Compensacion?"
                     _Msg.ShowDialog()
@@ -99,8 +99,10 @@ Partial Public Class Tran_Compensacion
 
                         End If
                     End If
+                    End Using
 
                 End If
+                End Using
 
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
