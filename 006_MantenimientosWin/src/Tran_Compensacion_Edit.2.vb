@@ -113,7 +113,7 @@ Partial Public Class Tran_Compensacion_Edit
         ' Only new records refetch the rate on a date change. An existing record keeps its stored
         ' rate, even when loading its date fires this event. The rate is always fetched for
         ' currency "02", whatever cbMoneda holds.
-        If deFechaEmision.EditValue <> deFechaEmision.OldEditValue And _Id_Registro = 0 Then
+        If TB.Rows.Count = 0 And deFechaEmision.EditValue <> deFechaEmision.OldEditValue And _Id_Registro = 0 Then
             Tipo_Cambio("02", deFechaEmision.EditValue)
         End If
     End Sub
