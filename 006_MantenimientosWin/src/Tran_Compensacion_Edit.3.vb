@@ -55,7 +55,7 @@ Partial Public Class Tran_Compensacion_Edit
                 Exit Sub
             End If
 
-            Dim f As New Mensaje_Confirmacion
+            Using f As New Mensaje_Confirmacion
 
             f.Titulo = "Compensacion"
             f.Mensaje = "¿Desea Grabar la Compensacion?"
@@ -101,6 +101,7 @@ Partial Public Class Tran_Compensacion_Edit
                     End If
                 End If
             End If
+            End Using
 
 
         Catch ex As Exception
