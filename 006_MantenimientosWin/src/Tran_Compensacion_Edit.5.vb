@@ -167,6 +167,7 @@ Partial Public Class Tran_Compensacion_Edit
 
             End If
         End If
+        frm.Dispose()
 
         ' Accepting changes clears the row states, so RowState cannot later tell which lines were
         ' added or edited. This also runs when the dialog was cancelled.

@@ -85,6 +85,7 @@ Partial Public Class Tran_Compensacion_Edit
                 End If
 
             End With
+            Frm.Dispose()
         Else
             Dim Frm As Tran_Registrado = New Tran_Registrado
             Frm.Programa = General.ePrograma.Aplicaciones_Contables
