@@ -388,6 +388,7 @@ Partial Public Class Tran_Compensacion_Edit
                 Next
 
             End If
+            Frm.Dispose()
 
         End If
         ' This runs in both paths, including a cancelled dialog, so the grid and totals are always

@@ -103,6 +103,7 @@ Partial Public Class Tran_Compensacion_Edit
                 End If
             Next
         End If
+        pop_reg.Dispose()
         ' Runs even when the dialog was cancelled.
         GridView2.RefreshData()
         GridView2.BestFitColumns()
