@@ -133,7 +133,7 @@ Public Class Tran_Cuenta_Partida_Concepto
             If _Centro_Costo <> "" Then
                 busCentroCostos.Codigo = _Centro_Costo
             End If
-            If _IdAnexo > 0 Then
+            If _IdAnexo <> "" AndAlso _IdAnexo > 0 Then
                 busAnexo.Codigo = _IdAnexo
             End If
         Catch ex As Exception
@@ -282,7 +282,7 @@ Public Class Tran_Cuenta_Partida_Concepto
                 End If
                 If Plan_Contable_BL.Obtener_Variable(Partida_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "anexo_obligatorio") = "S" Then
                     busAnexo.Enabled = True
-                    busAnexo.Filtro = "idtipoanexo='" & Replace(busGeneral.Tabla.Rows(0).Item("idtipoanexo").ToString(), "'", "''") & "'"
+                    busAnexo.Filtro = "idtipoanexo='" & Replace(Convert.ToString(Plan_Contable_BL.Obtener_Variable(Partida_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "idtipoanexo")), "'", "''") & "'"
                     busAnexo.Codigo = ""
                     busAnexo.popTexto.EditValue = ""
                 Else
@@ -300,7 +300,7 @@ Public Class Tran_Cuenta_Partida_Concepto
                 End If
                 If Plan_Contable_BL.Obtener_Variable(Concepto_Contable_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "anexo_obligatorio") = "S" Then
                     busAnexo.Enabled = True
-                    busAnexo.Filtro = "idtipoanexo='" & Replace(busGeneral.Tabla.Rows(0).Item("idtipoanexo").ToString(), "'", "''") & "'"
+                    busAnexo.Filtro = "idtipoanexo='" & Replace(Convert.ToString(Plan_Contable_BL.Obtener_Variable(Concepto_Contable_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "idtipoanexo")), "'", "''") & "'"
                     busAnexo.Codigo = ""
                     busAnexo.popTexto.EditValue = ""
                 Else
