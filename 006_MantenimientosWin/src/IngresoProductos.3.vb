@@ -471,7 +471,7 @@ Partial Public Class IngresoProductos
             t.WriteLine("Entregado por: ")
             t.WriteLine(StrDup(tamano_linea_x_defecto, "_"))
             t.WriteLine("")
-            t.WriteLine((String.Concat("Usuario: ", ConfigurationManager.AppSettings("usuario_id"))).PadRight(22) & (BE.Fecha.Date & " " & Format(BE.Fecha, "H:m")).PadLeft(16))
+            t.WriteLine((String.Concat("Usuario: ", ConfigurationManager.AppSettings("usuario_id"))).PadRight(22) & (BE.Fecha.Date & " " & Format(BE.Fecha, "H:mm")).PadLeft(16))
 
             t.WriteLine(Chr(27) & Chr(100) & Chr(8)) 'feed = lineas
             t.WriteLine(Chr(27) & Chr(105)) 'corte papel

@@ -81,9 +81,9 @@ Partial Public Class PartesAlmacen
             fs.WriteLine(StrDup(Ancho, "_"))
             fs.WriteLine("")
             ' The user part is 22 characters and the date part 16, leaving 2 of the 40 columns
-            ' unused. The format "H:m" drops leading zeros, e.g. 09:05 prints as 9:5.
+            ' unused. The format "H:mm" keeps the minutes' zero, e.g. 09:05 prints as 9:05.
             fs.WriteLine(("Usuario: " + System.Configuration.ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & _
-                         (Fecha.Date & " " & Format(Fecha, "H:m")).PadLeft(16))
+                         (Fecha.Date & " " & Format(Fecha, "H:mm")).PadLeft(16))
 
             ' ESC d 8 feeds eight lines so the last text clears the cutter before the ESC i cut.
             fs.WriteLine(Chr(27) + Chr(100) + Chr(8))
@@ -180,7 +180,7 @@ Partial Public Class PartesAlmacen
             fs.WriteLine(StrDup(Ancho, "_"))
             fs.WriteLine("")
             fs.WriteLine(("Usuario: " + System.Configuration.ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & _
-                         (Fecha.Date & " " & Format(Fecha, "H:m")).PadLeft(16))
+                         (Fecha.Date & " " & Format(Fecha, "H:mm")).PadLeft(16))
 
             fs.WriteLine(Chr(27) + Chr(100) + Chr(8))
             fs.WriteLine(Chr(27) + Chr(105))     'CORTA PAPEL EPSON

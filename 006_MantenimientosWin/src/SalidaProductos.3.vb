@@ -476,9 +476,9 @@ Partial Public Class SalidaProductos
             escrito.WriteLine("Entregado por: ")
             escrito.WriteLine(StrDup(Cuenta, "_"))
             escrito.WriteLine("")
-            ' 22 characters for the user and 16 for the date and time, right-aligned. "H:m" does
-            ' not zero-pad, so 09:05 prints as 9:5.
-            escrito.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BE.Fecha.Date & " " & Format(BE.Fecha, "H:m")).PadLeft(16))
+            ' 22 characters for the user and 16 for the date and time, right-aligned. "H:mm"
+            ' pads the minutes, so 09:05 prints as 9:05.
+            escrito.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BE.Fecha.Date & " " & Format(BE.Fecha, "H:mm")).PadLeft(16))
 
             ' ESC d feeds paper and ESC i sends the cut command, after all text.
             escrito.WriteLine(Chr(27) & Chr(100) & Chr(8))

@@ -226,11 +226,11 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
     End Sub
 
     Public Sub ImprimirTicket(ByVal NroDoc As String, ByVal Imprimir As Boolean)
+        Dim objWriter As StreamWriter = Nothing
         Try
 
             Dim numDashes As Integer = 40
             Dim strFileName As String
-            Dim objWriter As StreamWriter
 
             Randomize()
             ' The name is the folder setting plus Rnd() plus ".txt", so ruta_impresion_pos must
@@ -321,7 +321,7 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
             objWriter.WriteLine(StrDup(numDashes, " "))
             ' The user part is padded to 22 characters and the date and time to 16, 38 columns in
             ' all.
-            objWriter.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (Fecha.Date & " " & Format(Fecha, "H:m")).PadLeft(16))
+            objWriter.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (Fecha.Date & " " & Format(Fecha, "H:mm")).PadLeft(16))
             objWriter.WriteLine(Chr(&H1B) & "d" & Chr(8)) 'Avanzar papel para cortar
             objWriter.WriteLine(Chr(&H1B) & "i") 'Cortar Papel
 
@@ -339,16 +339,17 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
             ' Errors are shown in an alert instead of being raised, so Ticket goes on to the next
             ' voucher after a failed print.
             AlertControl1.Show(Me, "Error", ex.Message)
+            If objWriter IsNot Nothing Then objWriter.Close()
         End Try
     End Sub
 
     Public Sub ImprimirticketAplicar(ByVal Imprimir As Boolean)
+        Dim objWriter As StreamWriter = Nothing
 
         Try
 
             Dim numDashes As Integer = 40
             Dim strFileName As String
-            Dim objWriter As StreamWriter
 
             Randomize()
             strFileName = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
@@ -397,6 +398,7 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
 
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", ex.Message)
+            If objWriter IsNot Nothing Then objWriter.Close()
         End Try
 
     End Sub

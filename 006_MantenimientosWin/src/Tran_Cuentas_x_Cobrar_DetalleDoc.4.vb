@@ -6,11 +6,11 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
     Inherits DevExpress.XtraEditors.XtraForm
 
     Public Sub ImprimirticketGiftCardAplicar(ByVal Imprimir As Boolean)
+        Dim libro As IO.StreamWriter = Nothing
         Try
             ' Every centred or padded line uses this width, which matches a 40-column receipt.
             Dim NumeroCaracteresxLinea As Integer = 40
             Dim dr_FPV As DataRow
-            Dim libro As IO.StreamWriter
             Dim Randomico As String
 
             Randomize()
@@ -71,6 +71,7 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
             ' Any failure, including file creation or printing, ends in an alert. Nothing is
             ' rethrown to the caller.
             AlertControl1.Show(Me, "Error", ex.Message)
+            If libro IsNot Nothing Then libro.Close()
         End Try
     End Sub
 

@@ -202,9 +202,9 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             Estado_Impresion.WriteLine(StrDup(Ancho, " "))
 
             ' The first part is padded to 22 and the second to 16, giving 38 characters. The date
-            ' is the document date, but the time is the print time, and "H:m" has no leading
-            ' zeros, so 9:05 prints as 9:5.
-            Estado_Impresion.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (Me.BE.Fecha.Date & " " & Format(Now, "H:m")).PadLeft(16))
+            ' is the document date, but the time is the print time, and "H:mm" pads the
+            ' minutes, so 9:05 prints as 9:05.
+            Estado_Impresion.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (Me.BE.Fecha.Date & " " & Format(Now, "H:mm")).PadLeft(16))
 
 
             If Vend_Codigo > 0 Then Estado_Impresion.WriteLine(("Vendedor: " & Vend_Desc).PadRight(Ancho))

@@ -260,9 +260,9 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             sw.WriteLine(StrDup(Tamaño_Linea, " "))
 
             ' Widths 22 + 16 = 38 fit the 40-character line. PadRight and PadLeft never truncate,
-            ' so a long usuario_id makes the line longer than 40. The "H:m" format has no leading
-            ' zeros, so 09:05 prints as "9:5".
-            sw.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BEGiftPos.Fecha.Date & " " & Format(BEGiftPos.Fecha, "H:m")).PadLeft(16))
+            ' so a long usuario_id makes the line longer than 40. The "H:mm" format pads the
+            ' minutes, so 09:05 prints as "9:05".
+            sw.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BEGiftPos.Fecha.Date & " " & Format(BEGiftPos.Fecha, "H:mm")).PadLeft(16))
             sw.WriteLine(Chr(27) & "d" & Chr(8))
             sw.WriteLine(Chr(27) & "i")
             sw.Close()

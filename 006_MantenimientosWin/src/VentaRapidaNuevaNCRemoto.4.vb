@@ -91,9 +91,9 @@ Partial Public Class VentaRapidaNuevaNCRemoto
 
 
             Archivohomologacion.WriteLine(StrDup(Caracteres, " "))
-            ' 22 + 16 = 38 characters, which fits the 40-character line. "H:m" prints 09:05 as
-            ' 9:5.
-            Archivohomologacion.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (CStr(BE.Fecha.Date) & " " & Format(BE.Fecha, "H:m")).PadLeft(16))
+            ' 22 + 16 = 38 characters, which fits the 40-character line. "H:mm" prints 09:05 as
+            ' 9:05.
+            Archivohomologacion.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (CStr(BE.Fecha.Date) & " " & Format(BE.Fecha, "H:mm")).PadLeft(16))
 
             Archivohomologacion.WriteLine(StrDup(Caracteres, "="))
             BEDocumento = Documento_BL.Obtener_POS(BE.Codigo_Documento)

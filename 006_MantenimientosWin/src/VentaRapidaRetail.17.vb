@@ -469,10 +469,10 @@ Partial Public Class VentaRapidaRetail
 
             strm.WriteLine(StrDup(tamTotal, " "))
 
-            ' The date comes from the sale, but the time is the clock at printing, without leading
-            ' zeros, as in "9:5".
-            strm.WriteLine(("Usuario: " & System.Configuration.ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BE.Fecha.Date & " " & Format(Now, "H:m")).PadLeft(tamColCantidad))
-            prt.TextoExtremos("Usuario: " & System.Configuration.ConfigurationManager.AppSettings("usuario_id"), BE.Fecha.Date & " " & Format(Now, "H:m"))
+            ' The date comes from the sale, but the time is the clock at printing, as in
+            ' "9:05".
+            strm.WriteLine(("Usuario: " & System.Configuration.ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BE.Fecha.Date & " " & Format(Now, "H:mm")).PadLeft(tamColCantidad))
+            prt.TextoExtremos("Usuario: " & System.Configuration.ConfigurationManager.AppSettings("usuario_id"), BE.Fecha.Date & " " & Format(Now, "H:mm"))
             If Vend_Codigo > 0 Then
                 strm.WriteLine(("Vendedor: " & Vend_Desc).PadRight(tamTotal))
                 prt.TextoIzquierda(("Vendedor: " & Vend_Desc).PadRight(tamTotal))

@@ -199,9 +199,9 @@ Partial Public Class VentaRapidaRetail
             End If
 
 
-            ' "H:m" has no leading zeros, so 09:05 prints as 9:5. The user part is padded to 22
+            ' "H:mm" pads the minutes, so 09:05 prints as 9:05. The user part is padded to 22
             ' and the date part to 16.
-            sw.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BESep.Fecha.Date & " " & Format(BESep.Fecha, "H:m")).PadLeft(16))
+            sw.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BESep.Fecha.Date & " " & Format(BESep.Fecha, "H:mm")).PadLeft(16))
 
             '*****************************************************
             '****************Seteando Impresora*******************

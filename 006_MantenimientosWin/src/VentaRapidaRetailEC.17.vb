@@ -473,10 +473,10 @@ Partial Public Class VentaRapidaRetailEC
 
 
             Escritor.WriteLine(StrDup(separacion_impresion, " "))
-            ' "H:m" prints hour and minute without leading zeros, so 9:05 prints as "9:5". The
+            ' "H:mm" prints the minutes with their leading zero, so 9:05 prints as "9:05". The
             ' time is when the ticket is printed, and the date is the sale date.
-            Escritor.WriteLine(("Usuario: " + System.Configuration.ConfigurationManager.AppSettings("usuario_id")).PadRight(22) + (String.Concat(CStr(BE.Fecha.Date), " " + Format(Now(), "H:m")).PadLeft(posicion3)))
-            Ticket.TextoExtremos("Usuario: " + System.Configuration.ConfigurationManager.AppSettings("usuario_id"), String.Concat(CStr(BE.Fecha.Date), " " + Format(Now(), "H:m")))
+            Escritor.WriteLine(("Usuario: " + System.Configuration.ConfigurationManager.AppSettings("usuario_id")).PadRight(22) + (String.Concat(CStr(BE.Fecha.Date), " " + Format(Now(), "H:mm")).PadLeft(posicion3)))
+            Ticket.TextoExtremos("Usuario: " + System.Configuration.ConfigurationManager.AppSettings("usuario_id"), String.Concat(CStr(BE.Fecha.Date), " " + Format(Now(), "H:mm")))
             If Vend_Codigo > 0 Then
                 Escritor.WriteLine(("Vendedor: " + Vend_Desc).PadRight(separacion_impresion))
                 Ticket.TextoIzquierda(("Vendedor: " + Vend_Desc).PadRight(separacion_impresion))

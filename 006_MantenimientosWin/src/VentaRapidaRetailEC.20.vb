@@ -126,8 +126,8 @@ Partial Public Class VentaRapidaRetailEC
             If Vend_Codigo > 0 Then
                 impresora.WriteLine(("Vendedor: " + Vend_Desc).PadRight(Longitud_Linea))
             End If
-            ' 22 + 16 columns. "H:m" does not zero-pad, so 09:05 prints as 9:5.
-            impresora.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (CStr(BESep.Fecha.Date) & " " & Format((BESep.Fecha), "H:m")).PadLeft(16))
+            ' 22 + 16 columns. "H:mm" pads the minutes, so 09:05 prints as 9:05.
+            impresora.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (CStr(BESep.Fecha.Date) & " " & Format((BESep.Fecha), "H:mm")).PadLeft(16))
             ' ESC d feeds 8 lines so the text clears the cutter before ESC i cuts.
             impresora.WriteLine(Chr(27) & Chr(100) & Chr(8))
             impresora.WriteLine(Chr(27) & Chr(105))

@@ -379,10 +379,10 @@ Partial Public Class VentaRapidaRetailEdit
             End If
 
             sw.WriteLine(StrDup(LongitudTicket, " "))
-            ' The "H:m" format drops leading zeros, so 9:05 prints as "9:5". The padding of 22
+            ' The "H:mm" format pads the minutes, so 9:05 prints as "9:05". The padding of 22
             ' plus 16 gives a 38-character line.
-            sw.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BE.Fecha.Date & " " & Format(Now, "H:m")).PadLeft(16))
-            oMPrinter.TextoExtremos("Usuario: " & ConfigurationManager.AppSettings("usuario_id"), (BE.Fecha.Date & " " & Format(Now, "H:m")))
+            sw.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BE.Fecha.Date & " " & Format(Now, "H:mm")).PadLeft(16))
+            oMPrinter.TextoExtremos("Usuario: " & ConfigurationManager.AppSettings("usuario_id"), (BE.Fecha.Date & " " & Format(Now, "H:mm")))
             ' The seller line is printed only when a seller is assigned.
             If Vend_Codigo > 0 Then
                 sw.WriteLine(("Vendedor: " & Vend_Desc).PadRight(LongitudTicket))

@@ -382,10 +382,10 @@ Partial Public Class VentaRapidaRetailEditLocal
             DocImpresion.WriteLine(StrDup(Caracteres, " "))
 
 
-            ' The date comes from the sale, but the time is the current clock, formatted without
-            ' leading zeros: 9:05 prints as "9:5".
-            DocImpresion.WriteLine(("Usuario: " & System.Configuration.ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BE.Fecha.Date & " " & Format(Now, "H:m")).PadLeft(16))
-            Print_Tck.TextoExtremos("Usuario: " & System.Configuration.ConfigurationManager.AppSettings("usuario_id"), (BE.Fecha.Date & " " & Format(Now, "H:m")))
+            ' The date comes from the sale, but the time is the current clock, formatted with
+            ' the minutes' zero: 9:05 prints as "9:05".
+            DocImpresion.WriteLine(("Usuario: " & System.Configuration.ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BE.Fecha.Date & " " & Format(Now, "H:mm")).PadLeft(16))
+            Print_Tck.TextoExtremos("Usuario: " & System.Configuration.ConfigurationManager.AppSettings("usuario_id"), (BE.Fecha.Date & " " & Format(Now, "H:mm")))
             ' The salesperson line prints only when a salesperson code greater than zero is set.
             If Vend_Codigo > 0 Then
                 DocImpresion.WriteLine(("Vendedor: " & Vend_Desc).PadRight(Caracteres))
