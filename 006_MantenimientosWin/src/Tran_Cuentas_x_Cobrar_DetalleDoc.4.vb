@@ -104,7 +104,7 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro para eliminar", "error", My.Resources.problema)
         End If
         ' Delete only marks rows as deleted. AcceptChanges removes them from Rows, so later loops
-        ' and the Rows.Count + 1 numbering no longer see them. It also runs when nothing was
+        ' and the sequence numbering no longer see them. It also runs when nothing was
         ' deleted.
         Tabla_FPV.AcceptChanges()
         GridView1.RefreshData()
@@ -126,7 +126,7 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
         Next
 
         Dim NewRow As DataRow = Tabla_FPV.NewRow
-        NewRow("secuencia_movimiento") = Tabla_FPV.Rows.Count + 1
+        NewRow("secuencia_movimiento") = SiguienteSecuencia()
         NewRow("codigo_forma_pagoventa") = "001"
         NewRow("codigo_moneda") = "01"
         NewRow("forma_pagoventa") = "EFECTIVO S/."
@@ -175,7 +175,7 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
         Next
 
         Dim NewRow As DataRow = Tabla_FPV.NewRow
-        NewRow("secuencia_movimiento") = Tabla_FPV.Rows.Count + 1
+        NewRow("secuencia_movimiento") = SiguienteSecuencia()
         NewRow("codigo_forma_pagoventa") = "001"
         NewRow("codigo_moneda") = "02"
         NewRow("forma_pagoventa") = "EFECTIVO US$"
@@ -231,7 +231,7 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
         Next
 
         Dim NewRow As DataRow = Tabla_FPV.NewRow
-        NewRow("secuencia_movimiento") = Tabla_FPV.Rows.Count + 1
+        NewRow("secuencia_movimiento") = SiguienteSecuencia()
         NewRow("codigo_forma_pagoventa") = Codigo_Forma_PagoVenta
         NewRow("codigo_moneda") = "01"
         NewRow("forma_pagoventa") = Forma_PagoVenta & " S/."
@@ -391,7 +391,7 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
             NewRow("flag_nc_otro_pos") = "S"
         End If
 
-        NewRow("secuencia_movimiento") = Tabla_FPV.Rows.Count + 1
+        NewRow("secuencia_movimiento") = SiguienteSecuencia()
         NewRow("codigo_forma_pagoventa") = "004"
         NewRow("codigo_moneda") = "01"
         NewRow("forma_pagoventa") = "PAGO CON NC/" & Documento_NC & " S/."
@@ -468,7 +468,7 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
             newrow("gift_diferencia") = newrow("gift_saldo") - newrow("gift_importe_total")
             Diferencia = newrow("gift_importe_total")
         End If
-        newrow("secuencia_movimiento") = Tabla_FPV.Rows.Count + 1
+        newrow("secuencia_movimiento") = SiguienteSecuencia()
         newrow("codigo_forma_pagoventa") = Configuration.ConfigurationManager.AppSettings("codigo_gift_card_pos")
         newrow("codigo_moneda") = "01"
         newrow("forma_pagoventa") = "GIFT Nro " & BEGiftCard.Gift_Card & " S/."
@@ -481,5 +481,15 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
         GridView1.RefreshData()
         GridView1.BestFitColumns()
     End Sub
+
+    Private Function SiguienteSecuencia() As Integer
+        Dim Maximo As Integer = 0
+        For Each dr As DataRow In Tabla_FPV.Rows
+            If dr.RowState <> DataRowState.Deleted AndAlso Not IsDBNull(dr("secuencia_movimiento")) AndAlso CInt(dr("secuencia_movimiento")) > Maximo Then
+                Maximo = CInt(dr("secuencia_movimiento"))
+            End If
+        Next
+        Return Maximo + 1
+    End Function
 
 End Class
