@@ -16,8 +16,8 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
 
             If Fila("codigo_forma_pagoventa") = "000" Then
 
-                Fila("importe") = Format(SCambio, "n")
-                Fila("importe_total") = Format(SCambio, "n")
+                Fila("importe") = -Format(SCambio, "n")
+                Fila("importe_total") = -Format(SCambio, "n")
 
                 Exit Sub
             End If
@@ -162,7 +162,7 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
 
 
         ' Anything that is not cash ("001"), credit note ("004") or the configured gift-card code
-        ' is added to P_TC. That includes the change row "000" once Vuelto has added it.
+        ' is added to P_TC. The change row "000" that Vuelto adds is left out.
         For Each Fila As DataRow In Tabla_FPV.Rows
 
             If Fila("codigo_forma_pagoventa") = "001" Then
@@ -176,6 +176,8 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
             ElseIf Fila("codigo_forma_pagoventa") = System.Configuration.ConfigurationManager.AppSettings("codigo_gift_card_pos") Then
 
                 P_Gift = P_Gift + Fila("importe_total")
+
+            ElseIf Fila("codigo_forma_pagoventa") = "000" Then
 
             Else
 
@@ -538,8 +540,8 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
                     BECierreCaja.Fecha = Fecha_Pago
                     BE_Central.Movimientos = LD
 
-                    If Documento_Caja_Sede_Central_BL.NuevoMovimiento_Venta(BE_Central, BECierreCaja, Con_SC) Then
-
+                    If Not Documento_Caja_Sede_Central_BL.NuevoMovimiento_Venta(BE_Central, BECierreCaja, Con_SC) Then
+                        AlertControl1.Show(Me, "Error", "No se grabo el movimiento en la sede central", "error", My.Resources.problema)
                     End If
                 End If
             Next
