@@ -191,14 +191,14 @@ Public Class DistribucionCentroCosto
         ' Only the tab in view is exported. The ALMACENES page is hidden, so the Else branch
         ' covers TOTAL OC.
         If XtraTabControl1.SelectedTabPage Is XtraTabPage1 Then
-            ' The suffix makes a new path beside the temp file, and the .xls extension lets
+            ' A random name in the temp folder makes a new path, and the .xls extension lets
             ' Process.Start open it in the associated program.
-            Dim nombreArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Solicitud_Distribucion.xls"
+            Dim nombreArchivo As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "_Solicitud_Distribucion.xls"
             GridView1.ExportToXls(nombreArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(nombreArchivo)
         Else
-            Dim nombreArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Solicitud_Distribucion.xls"
+            Dim nombreArchivo As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "_Solicitud_Distribucion.xls"
             GridView3.ExportToXls(nombreArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(nombreArchivo)

@@ -166,9 +166,9 @@ Partial Public Class Tran_Distribucion
 
     Public Sub Exportar()
 
-        ' GetTempFileName creates an empty .tmp file; adding the suffix gives a different path, so
-        ' that .tmp file stays behind and the export is written beside it.
-        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Solicitud_Distribucion.xls"
+        ' A random name in the temp folder gives a unique path, and no empty .tmp file is left
+        ' behind.
+        Dim Archivo As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_Solicitud_Distribucion.xls"
         ' Exports what the view shows, so only this product's filtered rows are written.
         Me.GridView1.ExportToXls(Archivo)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
