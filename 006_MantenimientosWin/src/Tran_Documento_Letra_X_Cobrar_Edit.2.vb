@@ -192,6 +192,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                     AlertControl1.Show(Me, "Eliminado", "Se elimino el Documento: " & doc, "ok", My.Resources.ok)
                 End If
             End If
+            msg.Dispose()
         Else
             AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro para eliminar", "error", My.Resources.problema)
         End If

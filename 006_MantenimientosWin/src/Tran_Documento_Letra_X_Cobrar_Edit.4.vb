@@ -190,7 +190,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                 Exit Sub
             End If
 
-            Dim YesNo As New Mensaje_Confirmacion
+            Using YesNo As New Mensaje_Confirmacion
             YesNo.Titulo = "Credito"
             YesNo.Mensaje = "¿Desea Grabar el Credito?"
             YesNo.ShowDialog()
@@ -224,7 +224,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
 
                             Inicio()
 
-                            Dim VI As New Tran_Voucher_Imprimir
+                            Using VI As New Tran_Voucher_Imprimir
                             VI.IdRegistro = IdVoucher
                             VI.Anio_Contable = CDate(deFechaEmision.EditValue).Year
                             VI.Mes_Contable = CDate(deFechaEmision.EditValue).Month
@@ -237,6 +237,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                             Else
                                 Me.Close()
                             End If
+                            End Using
 
                         Else 'Registro Error
                             AlertControl1.Show(Me, "Error", "No se grabo el Credito", "error", My.Resources.problema)
@@ -248,7 +249,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                             If _Padre.Visible Then _Padre.Actualizar()
                             Inicio()
 
-                            Dim VI As New Tran_Voucher_Imprimir
+                            Using VI As New Tran_Voucher_Imprimir
                             VI.IdRegistro = IdVoucher
                             VI.Anio_Contable = CDate(deFechaEmision.EditValue).Year
                             VI.Mes_Contable = CDate(deFechaEmision.EditValue).Month
@@ -260,6 +261,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                             Else
                                 Me.Close()
                             End If
+                            End Using
 
                         Else 'Registro Error
                             AlertControl1.Show(Me, "Error", "No se actualizo el Credito", "error", My.Resources.problema)
@@ -269,6 +271,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                     End If
                 End If
             End If
+            End Using
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try

@@ -124,6 +124,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                     End If
                 End If
             End If
+            _Form.Dispose()
         Else
             Dim _Form As New Registrado
             _Form.Flag_CxC = True
@@ -374,6 +375,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                     End If
                 Next
             End If
+            _Form.Dispose()
         End If
         ' This runs on both paths, including after a cancelled dialog, so the grid and the totals
         ' always reflect TB.
