@@ -210,12 +210,12 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
         If GridView2.IsFocusedView Then
             ' The ".xls" suffix makes Process.Start open the file with the program registered for
             ' that extension.
-            Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Documentos.xls"
+            Dim archivo As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "_Documentos.xls"
             GridView2.ExportToXls(archivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(archivo)
         Else
-            Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Cuotas.xls"
+            Dim archivo As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "_Cuotas.xls"
             GridView1.ExportToXls(archivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(archivo)

@@ -18,7 +18,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
             ' A record not yet saved (id zero or less) prints nothing and shows no message.
             If _Id_Registro > 0 Then
 
-                Dim f_Resumen As New Tran_Documento_Letra_X_Cobrar_Imprimir
+                Using f_Resumen As New Tran_Documento_Letra_X_Cobrar_Imprimir
                 f_Resumen.ShowDialog()
                 ' The dialog sets Tag to "1" only on confirmation, so closing it any other way
                 ' prints nothing.
@@ -35,7 +35,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
 
                                 Actualizar_Labels()
 
-                                ds = Nothing
+                                ds = fnEstructura()
 
                                 For Each x As DataRow In TB.Rows
                                     Dim dr As DataRow = ds.Tables(0).NewRow
@@ -154,14 +154,14 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
 
                                 ds_E.Tables(0).AcceptChanges()
 
-                                Dim Rpt_E As Object
+                                Dim Rpt_E As Object = New Reportes.Win.Rpt_Letra_x_Cobrar
 
                                 ' LoadLayout reads from a file, so the stored template text is
-                                ' first written to a new path built from a temp file name plus
-                                ' "_repx".
-                                Dim tmpLayout_E As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+                                ' first written to a random name in the temp folder plus "_repx".
+                                Dim tmpLayout_E As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_repx"
                                 System.IO.File.WriteAllText(tmpLayout_E, Plantilla_BL.traerPlantilla(51, ""))
                                 Rpt_E.LoadLayout(tmpLayout_E)
+                                System.IO.File.Delete(tmpLayout_E)
 
                                 Rpt_E.SqlConnection1.ConnectionString = TelviZo.BusinessEntities.General.Conexion
                                 ' The "girador" parameter takes the first source document's "doc"
@@ -201,7 +201,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
 
                             ds.Tables(0).AcceptChanges()
 
-                            Dim tmpLayout As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+                            Dim tmpLayout As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_repx"
                             ' Only the first template returned is used.
                             Dim TB_Plantilla As DataTable = Plantilla_BL.Lista_CB(7, "N")
                             Dim Plantilla As String = ""
@@ -218,6 +218,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                             Rpt.SqlConnection1.ConnectionString = TelviZo.BusinessEntities.General.Conexion
                             System.IO.File.WriteAllText(tmpLayout, Plantilla)
                             Rpt.LoadLayout(tmpLayout)
+                            System.IO.File.Delete(tmpLayout)
 
                             If TB.Rows.Count > 0 Then
                                 Rpt.Parameters("girador").Value = TB.Rows(0).Item("doc")
@@ -343,6 +344,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
 
                     End If
                 End If
+                End Using
             End If
 
         Catch ex As Exception
