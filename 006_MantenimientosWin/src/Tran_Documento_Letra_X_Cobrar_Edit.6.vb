@@ -103,7 +103,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                     If General.CredencialSistema = General.eCredencial.Ixvidor Then
                         ' Numbering continues from the stored document number. For example, 500
                         ' gives 501, 502 and so on.
-                        row!documento = iDocumento + i
+                        row!documento = iDocumento + row!cuota
                     Else
                         row!documento = row!cuota
                     End If
