@@ -33,6 +33,9 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
             Else
                 _Form.Importe = GridView2.GetFocusedRowCellValue("total_dolares")
             End If
+            If GridView2.GetFocusedRowCellValue("idprovision") > 0 Then
+                _Form.Importe = _Form.Importe * -1
+            End If
             _Form.ShowDialog()
             ' A Tag of "1" is the dialog's accept signal. Any other value leaves the table
             ' untouched.
