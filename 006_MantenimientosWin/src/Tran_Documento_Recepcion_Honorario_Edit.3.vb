@@ -12,7 +12,7 @@ Partial Public Class Tran_Documento_Recepcion_Honorario_Edit
     Private Sub txtSerieDocumento_Validated(sender As Object, e As EventArgs) Handles txtSerieDocumento.Validated
         ' Pads a short numeric series to three digits, e.g. "1" becomes "001"; longer or empty
         ' values are left as typed.
-        If Not txtSerieDocumento.EditValue.ToString.Length > 3 Then
+        If Not Len(CStr(txtSerieDocumento.EditValue)) > 3 Then
             If CStr(txtSerieDocumento.EditValue) <> "" Then
                 txtSerieDocumento.Text = Format(CInt(txtSerieDocumento.EditValue), "000")
             End If
@@ -61,7 +61,7 @@ Partial Public Class Tran_Documento_Recepcion_Honorario_Edit
     Private Sub txtNumeroDocumento_Validated(sender As Object, e As EventArgs) Handles txtNumeroDocumento.Validated
         ' Pads a short numeric number to seven digits, e.g. "45" becomes "0000045"; longer or
         ' empty values are left as typed.
-        If Not txtNumeroDocumento.EditValue.ToString.Length > 7 Then
+        If Not Len(CStr(txtNumeroDocumento.EditValue)) > 7 Then
             If CStr(txtNumeroDocumento.EditValue) <> "" Then
                 txtNumeroDocumento.Text = Format(CInt(txtNumeroDocumento.EditValue), "0000000")
             End If
@@ -212,11 +212,10 @@ Partial Public Class Tran_Documento_Recepcion_Honorario_Edit
                 End If
 
                 busProveedor.Codigo = BE.IdPersona
+                deFechaEmision.EditValue = BE.Fecha_Emision
                 busPartida.Codigo = BE.Partida
                 busCentroCostos.Codigo = BE.Centro_Costo
                 cbMoneda.EditValue = BE.Codigo_Moneda
-
-                deFechaEmision.EditValue = BE.Fecha_Emision
                 ' The amount is read from the column that matches the record's currency.
                 If BE.Codigo_Moneda = "01" Then
                     txtImporte.EditValue = BE.Valor_Venta_Soles
