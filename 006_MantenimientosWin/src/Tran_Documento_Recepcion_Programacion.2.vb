@@ -232,7 +232,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion
                         If Me.BandedGridView1.GetFocusedRowCellValue("flag_enviado") <> "S" Then
                             ' A schedule that is already voided is skipped without a message.
                             If Me.BandedGridView1.GetFocusedRowCellValue("codigo_estado") <> "05" Then 'Anulado
-                                Dim frm As New Mensaje_Confirmacion
+                                Using frm As New Mensaje_Confirmacion
                                 frm.Titulo = "Anular"
                                 frm.Mensaje = "¿Desea anular la Programacion N°: " & Me.BandedGridView1.GetFocusedRowCellValue("numeracion_proyecto")
                                 frm.ShowDialog()
@@ -255,6 +255,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion
                                         End If
                                     End If
                                 End If
+                                End Using
                             End If
                         Else
                             AlertControl1.Show(Me, "Error", "Una Programacion enviada no se puede anular", "error", My.Resources.Resources.problema)

@@ -59,8 +59,10 @@ Partial Public Class Tran_Documento_Recepcion_Programacion
                                                 AlertControl1.Show(Me, "Error", "No se aprobo la Programacion N°: " & NumeracionOP, "error", My.Resources.problema)
                                             End If
                                         End If
+                                        _Motivo.Dispose()
                                     End If
                                 End If
+                                Mensaje.Dispose()
                             End If
                         Else
                             AlertControl1.Show(Me, "Error", "Una Programacion enviada no se puede aprobar", "error", My.Resources.problema)
@@ -107,6 +109,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion
                                         End If
                                     End If
                                 End If
+                                Mensaje.Dispose()
                             End If
                         Else
                             AlertControl1.Show(Me, "Error", "Una Programacion que no esta aprobada no se puede enviar", "error", My.Resources.problema)
@@ -208,6 +211,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion
                 Dim Ver_Auditoria As New Ver_Auditoria()
                 Ver_Auditoria.Id_Registro = Me.BandedGridView1.GetFocusedRowCellValue("idauditoria")
                 Ver_Auditoria.ShowDialog()
+                Ver_Auditoria.Dispose()
                 ' The data reloads after the audit dialog closes. This method has no error
                 ' handler, so exceptions are not turned into alerts here.
                 Me.Actualizar()
@@ -219,6 +223,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion
                 Dim Ver_Auditoria As New Ver_Auditoria()
                 Ver_Auditoria.Id_Registro = Me.BandedGridView2.GetFocusedRowCellValue("idauditoria")
                 Ver_Auditoria.ShowDialog()
+                Ver_Auditoria.Dispose()
                 Me.Actualizar()
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
