@@ -45,7 +45,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion
                                         _Motivo.PWD = False
                                         _Motivo.ShowDialog()
 
-                                        If Mensaje.Tag = "1" Then
+                                        If _Motivo.Tag = "1" Then
                                             Resultado = Documento_Recepcion_Programacion_BL.Aprueba(Me.BandedGridView1.GetFocusedRowCellValue("codigo_programacion"),
                                                                                                     Me.BandedGridView1.GetFocusedRowCellValue("idauditoria"),
                                                                                                     _Motivo.Referencia)
