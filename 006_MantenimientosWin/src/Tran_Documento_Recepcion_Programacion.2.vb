@@ -82,6 +82,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion
         Actualizar_Inicio()
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed Then Exit Sub
         Actualizar_Fin()
     End Sub
 
@@ -181,7 +182,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion
     End Sub
     Sub Editar()
         ' Without edit permission this returns silently, and grid double-clicks do nothing either.
-        If btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then
+        If btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always AndAlso btnEditar.Enabled Then
             If Me.XtraTabControl1.SelectedTabPage Is XtraTabPage1 Then
                 If Me.BandedGridView1.GetFocusedRowCellValue("codigo_programacion") > 0 Then
                     ' An open editor is tagged with the schedule code, so a second open of the

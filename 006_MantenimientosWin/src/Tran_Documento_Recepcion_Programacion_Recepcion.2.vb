@@ -72,6 +72,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion_Recepcion
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed Then Exit Sub
         Actualizar_Fin()
     End Sub
 
@@ -172,7 +173,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion_Recepcion
     Public Sub Recepcionar()
         ' Without write access this does nothing, for the button and for double-clicks on either
         ' grid.
-        If Me.btnRecepcionar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Then
+        If Me.btnRecepcionar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always AndAlso Me.btnRecepcionar.Enabled Then
             If XtraTabControl1.SelectedTabPage Is Me.XtraTabPage1 Then
                 ' A code of zero or less shows the not-selected alert.
                 If BandedGridView1.GetFocusedRowCellValue("codigo_programacion") > 0 Then
