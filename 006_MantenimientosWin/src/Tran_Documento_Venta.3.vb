@@ -107,14 +107,14 @@ Partial Public Class Tran_Documento_Venta
         End If
 
 
-        ' The document type here is read from the focused grid row, not looked up from
-        ' id_Registro.
-        If Me.BandedGridView1.GetFocusedRowCellValue("codigo_documento") = "069" _
-           Or Me.BandedGridView1.GetFocusedRowCellValue("codigo_documento") = "003" _
-         Or Me.BandedGridView1.GetFocusedRowCellValue("codigo_documento") = "026" _
-           Or Me.BandedGridView1.GetFocusedRowCellValue("codigo_documento") = "041" Then
+        ' The document type here is looked up from id_Registro in TB, not read from the grid.
+        Dim codigo_Doc As String = CodigoDocumentoDe(id_Registro)
+        If codigo_Doc = "069" _
+           Or codigo_Doc = "003" _
+         Or codigo_Doc = "026" _
+           Or codigo_Doc = "041" Then
             Dim Importe_Ant As String = Documento_Transaccion_BL.Verificar_Documento_en_Movimiento_documento(id_Registro)
-            If documento_Referencia <> "" Then
+            If Not String.IsNullOrEmpty(Importe_Ant) Then
                 If Not (isMasivo) Then
                     Me.AlertControl1.Show(Me, "Denegado", "La Nota de credito " & Me.BandedGridView1.GetFocusedRowCellValue("doc") & " ya ha sido utilizado con el importe " & Importe_Ant, String.Empty, My.Resources.Resources.problema)
                 End If
@@ -124,6 +124,15 @@ Partial Public Class Tran_Documento_Venta
 
         End If
         Return Resultado
+    End Function
+
+    Private Function CodigoDocumentoDe(ByVal id_Registro As String) As String
+        For Each fila As DataRow In TB.Rows
+            If fila("idtransaccion").ToString() = id_Registro Then
+                Return fila("codigo_documento").ToString()
+            End If
+        Next
+        Return ""
     End Function
 
     Public Sub Editar()
@@ -170,7 +179,7 @@ Partial Public Class Tran_Documento_Venta
                         NuevoRegistro.Flag_consignacion = "N"
 
                         ' True is passed so the check shows no alerts while the editor opens.
-                        If EsDocumentoValido(Me.BandedGridView1.GetFocusedRowCellValue("idtransaccion"), True) = True Then
+                        If EsDocumentoValido(Me.BandedGridView1.GetFocusedRowCellValue("idtransaccion"), True) = False Then
                             NuevoRegistro.btnGrabar.Enabled = False
                         End If
                         NuevoRegistro.Show()
@@ -352,7 +361,7 @@ Partial Public Class Tran_Documento_Venta
         ' Msje_Error is cleared here so the next bulk run or refresh starts clean. The grid is
         ' reloaded either way, because some rows may have changed before a failure.
         If Msje_Error <> "" Then
-            Me.AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", "", My.Resources.Resources.problema)
+            Me.AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", Msje_Error, My.Resources.Resources.problema)
             Msje_Error = ""
             Actualizar()
         Else
