@@ -241,6 +241,7 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
         GridView2.RefreshData()
         GridView2.BestFitColumns()
         Actualizar_Labels()
+        f.Dispose()
 
 
     End Sub

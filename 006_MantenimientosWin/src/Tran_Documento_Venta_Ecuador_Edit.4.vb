@@ -306,6 +306,7 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
         Else
             busCliente.Focus()
         End If
+        frm.Dispose()
     End Sub
     Private Sub LabelControl16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelControl16.Click
 
