@@ -325,7 +325,7 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
                 End If
             Next
 
-            Dim f As New Mensaje_Confirmacion
+            Using f As New Mensaje_Confirmacion
             f.Titulo = "Doc. Venta"
             f.Mensaje = "¿Desea Grabar el Doc. Venta?"
             f.ShowDialog()
@@ -363,6 +363,7 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
                     End If
                 End If
             End If
+            End Using
 
 
         Catch ex As Exception
