@@ -227,8 +227,9 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
                     dr("codigo_producto") = r("codigo_producto")
                     dr("porc_dscto") = r("porc_descuento")
                     dr("idvendedor") = cboVendedor.Codigo
-                    ' A code of "0" means no salesperson, so the salesperson table is not read.
-                    If cboVendedor.Codigo <> "0" Then
+                    ' A code of "0" or an empty code means no salesperson, so the salesperson table
+                    ' is not read.
+                    If cboVendedor.Codigo <> "0" AndAlso cboVendedor.Codigo <> "" Then
                         dr("vendedor_nombre") = cboVendedor.Tabla.Rows(0)("vendedor")
                     Else
                         dr("vendedor_nombre") = ""
@@ -255,10 +256,11 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
                 ds.Tables(0).AcceptChanges()
                 repx = New RptDocumentoVenta
                 ' LoadLayout reads from a path, so the stored layout text is first written to a
-                ' temp file.
-                Dim fileTemp As String = My.Computer.FileSystem.GetTempFileName + "_repx"
+                ' temp file, named at random in the temp folder, and deleted once read.
+                Dim fileTemp As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) + "_repx"
                 File.WriteAllText(fileTemp, dt_serie.Rows(0)("archivo"))
                 repx.LoadLayout(fileTemp)
+                File.Delete(fileTemp)
                 ' The layout's own SQL connection is pointed at the current database before the
                 ' data is bound.
                 repx.SqlConnection1.ConnectionString = General.Conexion()
