@@ -81,6 +81,8 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
 
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema.", ex.Message, My.Resources.problema)
+        Finally
+            FrmRestecion.Dispose()
         End Try
     End Sub
 
