@@ -18,6 +18,7 @@ Partial Public Class Tran_Documento_Venta_Edit
     ''' alert and not rethrown.
     ''' </summary>
     Sub Imprimir()
+        Dim tbdetalcopy As DataTable = Nothing
         Try
             Dim TB_Marca As New DataTable
             ' Nothing is printed for a document that has not been saved yet (Id 0 or less).
@@ -30,7 +31,6 @@ Partial Public Class Tran_Documento_Venta_Edit
                 Dim Blmoneda As New Moneda_BL
                 Dim BEProducto As New Producto_BE
 
-                Dim tbdetalcopy As New DataTable
 
                 Vdata = Rpt_Cuenta_Por_Cobrar_BL.Listar_Documento_Venta
 
@@ -48,6 +48,19 @@ Partial Public Class Tran_Documento_Venta_Edit
                     dtresult.Columns.Add("precio_unitario", GetType(String))
                     dtresult.Columns.Add("importe_subtotal_item", GetType(String))
                     dtresult.Columns.Add("importe_total", GetType(String))
+                    dtresult.Columns.Add("producto", GetType(String))
+                    dtresult.Columns.Add("importe_impuesto", GetType(Decimal)).DefaultValue = 0D
+                    dtresult.Columns.Add("descuento", GetType(Decimal)).DefaultValue = 0D
+                    dtresult.Columns.Add("porc_descuento", GetType(Decimal)).DefaultValue = 0D
+                    dtresult.Columns.Add("glosa", GetType(String))
+                    dtresult.Columns.Add("unidad_medida", GetType(String))
+                    dtresult.Columns.Add("numero_guia", GetType(String))
+                    dtresult.Columns.Add("codigo_padre", GetType(String)).DefaultValue = ""
+                    dtresult.Columns.Add("producto_padre", GetType(String)).DefaultValue = ""
+                    dtresult.Columns.Add("producto2", GetType(String))
+                    dtresult.Columns.Add("codigo_color", GetType(String)).DefaultValue = ""
+                    dtresult.Columns.Add("color", GetType(String)).DefaultValue = ""
+                    dtresult.Columns.Add("talla", GetType(String)).DefaultValue = ""
                     dtresult.AcceptChanges()
 
                     ' Brand summary for the store settlement: one row per brand that has lines, in
@@ -61,6 +74,7 @@ Partial Public Class Tran_Documento_Venta_Edit
                             drresult.Item("codigo_producto") = ""
                             drresult.Item("codigo_unimed") = "01"
                             drresult.Item("descripcion") = r("marca") & " " & txtObs.EditValue
+                            drresult.Item("producto") = r("marca") & " " & txtObs.EditValue
                             ' Compute sums all lines of the brand. The loop therefore runs once
                             ' and exists only to skip brands with no lines (see Exit For).
                             drresult.Item("cantidad") = TB.Compute("sum(cantidad)", "codigo_marca='" & r("codigo_marca") & "'")
@@ -189,6 +203,7 @@ Partial Public Class Tran_Documento_Venta_Edit
                         dtpadre.Columns.Add("precio_unitario")
                         dtpadre.Columns.Add("porc_descuento")
                         dtpadre.Columns.Add("unidad_medida")
+                        dtpadre.Columns.Add("codigo_producto")
 
                         TBCopia = TB
                         TBCopia = SortedDataTable(TB, "codigo_padre ASC, color ASC")
@@ -212,6 +227,7 @@ Partial Public Class Tran_Documento_Venta_Edit
                                 newRowpadre.Item("precio_unitario") = r.Item("precio_unitario")
                                 newRowpadre.Item("porc_descuento") = r.Item("porc_descuento")
                                 newRowpadre.Item("unidad_medida") = r.Item("unidad_medida")
+                                newRowpadre.Item("codigo_producto") = r.Item("codigo_producto")
 
                                 dtpadre.Rows.Add(newRowpadre)
 
@@ -264,7 +280,7 @@ Partial Public Class Tran_Documento_Venta_Edit
                             ' Quantities and amounts are summed over every line of the group,
                             ' across all sizes.
                             For Each r2 As DataRow In TB.Rows
-                                If r.Item("codigo_padre") = r2.Item("codigo_padre") And r.Item("color") = r2.Item("color") Then
+                                If r.Item("codigo_padre") = r2.Item("codigo_padre") And IIf(IsDBNull(r.Item("color")), "", r.Item("color")) = IIf(IsDBNull(r2.Item("color")), "", r2.Item("color")) Then
                                     cantidadtotal = cantidadtotal + r2.Item("cantidad")
                                     detallesuma = detallesuma + r2.Item("importe_total")
                                     detallesuma2 = detallesuma2 + r2.Item("importe_subtotal_item")
@@ -437,7 +453,7 @@ Partial Public Class Tran_Documento_Venta_Edit
 
                 ' The template check runs after the rows are built. Without a saved layout for the
                 ' selected series nothing is previewed.
-                If IsDBNull(TB_Serie.Rows(cbSerie.ItemIndex)("archivo")) Or TB_Serie.Rows(cbSerie.ItemIndex)("archivo") = "" Then
+                If IsDBNull(TB_Serie.Rows(cbSerie.ItemIndex)("archivo")) OrElse TB_Serie.Rows(cbSerie.ItemIndex)("archivo") = "" Then
                     AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continuar.", "", My.Resources.problema)
                     Return
                 End If
@@ -447,9 +463,10 @@ Partial Public Class Tran_Documento_Venta_Edit
 
                 ' The series stores the layout as text, and LoadLayout reads it from a file. It is
                 ' written to a temporary path first.
-                Dim tempFileName As String = My.Computer.FileSystem.GetTempFileName() & "_repx"
+                Dim tempFileName As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_repx"
                 System.IO.File.WriteAllText(tempFileName, TB_Serie.Rows(cbSerie.ItemIndex)("archivo"))
                 rptDocumento.LoadLayout(tempFileName)
+                System.IO.File.Delete(tempFileName)
 
 
                 ' The connection and data sources are set after LoadLayout so values stored in the
@@ -477,6 +494,11 @@ Partial Public Class Tran_Documento_Venta_Edit
             ' All failures, including missing customer or document lookups, end here with the
             ' exception message in the alert.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        Finally
+            If tbdetalcopy IsNot Nothing Then
+                TB = tbdetalcopy
+                TB.AcceptChanges()
+            End If
         End Try
     End Sub
 #End Region
