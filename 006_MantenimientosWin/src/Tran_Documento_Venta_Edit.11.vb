@@ -223,14 +223,14 @@ Partial Public Class Tran_Documento_Venta_Edit
                                 ' example, 3 boxes × 12 + 5 bottles = 41. With no presentations
                                 ' the quantity is 0.
                                 If x!flag_predeterminado = "S" Then
-                                    cantidad += row.Item("botellas")
+                                    cantidad += IIf(IsDBNull(row.Item("botellas")), 0, row.Item("botellas"))
                                 Else
-                                    cantidad += Format(row.Item("cajas") * x!factor_alm_multiplica_por, 0)
+                                    cantidad += Format(IIf(IsDBNull(row.Item("cajas")), 0, row.Item("cajas")) * x!factor_alm_multiplica_por, 0)
                                 End If
                             Next
                         End If
                     Else
-                        cantidad = row.Item("cajas")
+                        cantidad = IIf(IsDBNull(row.Item("cajas")), 0, row.Item("cajas"))
                     End If
                 Else
                     ' Outside enmSistemaTerceros the quantity typed in stays unchanged.
