@@ -31,8 +31,10 @@ Partial Public Class Tran_Documento_Venta_Edit
         chAfectaInventario.Enabled = True
         busAlmacen.Enabled = True
         cbMovimiento.Enabled = True
+        rgDocumentoAlmacen.Enabled = True
 
         cboOrdenDistribucion.Visible = False
+        lblOrdenDistribucion.Visible = False
 
         ' CONTRA STOCK
         If cboMotivo.GetColumnValue("FLAG_CONTRA_STOCK") = "S" Then
@@ -54,7 +56,9 @@ Partial Public Class Tran_Documento_Venta_Edit
             Call camposDocAlmacen(True)
             Call documentoAlmacen()
 
+            RemoveHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
             chkConsignacion.EditValue = "N"
+            AddHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
         Else
             busAlmacen.Enabled = False
             ' Contra-stock off clears the warehouse to 0, but the contra-guide block below clears
@@ -144,7 +148,9 @@ Partial Public Class Tran_Documento_Venta_Edit
                 Call camposDocAlmacen(True)
                 Call documentoAlmacen()
 
+                RemoveHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
                 chkConsignacion.EditValue = "N"
+                AddHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
 
 
             Else
@@ -179,7 +185,9 @@ Partial Public Class Tran_Documento_Venta_Edit
                 Call camposDocAlmacen(True)
                 Call documentoAlmacen()
 
+                RemoveHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
                 chkConsignacion.EditValue = "N"
+                AddHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
 
 
             Else
@@ -354,7 +362,7 @@ Partial Public Class Tran_Documento_Venta_Edit
 
     Private Sub btnImportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnImportar.ItemClick
 
-        If Validar_Cabecera() = False Then Exit Sub
+        If Codigo_documento <> "003" AndAlso Validar_Cabecera() = False Then Exit Sub
         importar()
 
     End Sub
@@ -424,8 +432,8 @@ Partial Public Class Tran_Documento_Venta_Edit
                 dr.Item("importe_subtotal") = 0.0
                 dr.Item("importe_total") = 0.0
                 ' Empty units fall back to "01" and "NIU".
-                dr.Item("codigo_unimed") = IIf(row.Item("codigo_unimed") = "", "01", row.Item("codigo_unimed"))
-                dr.Item("codigo_unimed_sunat") = IIf(row.Item("codigo_unimed_sunat") = "", "NIU", row.Item("codigo_unimed_sunat"))
+                dr.Item("codigo_unimed") = IIf(IsDBNull(row.Item("codigo_unimed")) OrElse row.Item("codigo_unimed") = "", "01", row.Item("codigo_unimed"))
+                dr.Item("codigo_unimed_sunat") = IIf(IsDBNull(row.Item("codigo_unimed_sunat")) OrElse row.Item("codigo_unimed_sunat") = "", "NIU", row.Item("codigo_unimed_sunat"))
                 dr.Item("flag_inafecto") = chkVentaInafecta.EditValue
                 dr.Item("glosa") = ""
                 dr.Item("flag_titulo") = chkTransferenciaGratuita.EditValue
@@ -435,6 +443,8 @@ Partial Public Class Tran_Documento_Venta_Edit
             ' Imported rows are marked unchanged.
             TB.AcceptChanges()
         End If
+
+        _importar_excel.Dispose()
 
 
     End Sub
