@@ -44,7 +44,9 @@ Partial Public Class Tran_Documento_Venta_Edit
                     strMotivoAnulacion = f.MotivoAnulacion
                     BE.Glosa_SUNAT = strMotivoAnulacion
                     BE.CodigoTipoNota = f.CodigoTipoNota
+                    f.Dispose()
                 Else
+                    f.Dispose()
                     Return False
                 End If
             End If
