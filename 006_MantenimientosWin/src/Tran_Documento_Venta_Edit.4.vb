@@ -166,10 +166,12 @@ Partial Public Class Tran_Documento_Venta_Edit
             NuevoProducto.BE.Botellas = gvDetalle.GetFocusedRowCellValue("botellas")
         End If
 
-        NuevoProducto.BE.Cuenta = ""
-        NuevoProducto.BE.Partida = ""
-        NuevoProducto.BE.Codigo_Concepto = 0
-        NuevoProducto.BE.Codigo_Producto = ""
+        If Editar = False Then
+            NuevoProducto.BE.Cuenta = ""
+            NuevoProducto.BE.Partida = ""
+            NuevoProducto.BE.Codigo_Concepto = 0
+            NuevoProducto.BE.Codigo_Producto = ""
+        End If
         NuevoProducto.AgregarVarios = agregarVarios
         ' For document code "003" stock is never validated. For other codes, stock is checked only
         ' when the document affects inventory.
