@@ -110,8 +110,8 @@ Partial Public Class Tran_Documento_Venta_Edit
             Return Nothing
         End If
 
-        ' Any exception while reading the customer's identity type is swallowed and validation
-        ' still returns True.
+        ' An exception while reading the customer's identity type fails validation only for the
+        ' document codes checked below; otherwise validation still returns True.
         Try
             BE.Tipo_Identidad_Sunat = Me.busCliente.Tabla.Rows(0).Item("codigo_sunat")
 
@@ -131,7 +131,10 @@ Partial Public Class Tran_Documento_Venta_Edit
                 End If
             End If
         Catch ex As Exception
-
+            If busDocumento.Codigo = "001" Or busDocumento.Codigo = "067" Or busDocumento.Codigo = "002" Or busDocumento.Codigo = "068" Then
+                AlertControl1.Show(Me, "Error", "No se pudo verificar el tipo de identidad del Cliente", "error", My.Resources.problema)
+                Return False
+            End If
         End Try
 
         Return True
@@ -270,7 +273,7 @@ Partial Public Class Tran_Documento_Venta_Edit
                                 ' Runs only after the sale has an id, so the consignment details
                                 ' can be tied to that transaction.
                                 Kardex_BL.movimientoKardex(BEConsignacion, 0, Id)
-                                padre.actualizar()
+                                If Not IsNothing(padre) Then padre.actualizar()
 
                             End If
 
@@ -286,6 +289,11 @@ Partial Public Class Tran_Documento_Venta_Edit
                             If Not IsNothing(padre) Then padre.actualizar()
                             Me.Close()
                         Else
+                            If IdDoc > 0 Then
+                                Dim kardateoDev As Kardex_BE = Kardex_BL.Obtener_Cabecera(IdDoc)
+                                Kardex_BL.Anula(IdDoc, kardateoDev.IdAuditoria, kardateoDev.Codigo_Documento, 0, 0)
+                                IdDoc = 0
+                            End If
                             AlertControl1.Show(Me, "Error", "No se grabo el Doc. Venta", "error", My.Resources.problema)
                         End If
 
@@ -295,7 +303,7 @@ Partial Public Class Tran_Documento_Venta_Edit
 
                         AlertControl1.Show(Me, "Doc. Venta Actualizada", "Se actualizo el Doc. Venta", "Ok", My.Resources.ok)
                         If General.CredencialSistema = General.eCredencial.RallaZo Then
-                            padre.actualizar()
+                            If Not IsNothing(padre) Then padre.actualizar()
                         End If
                         Me.Close()
 
