@@ -44,6 +44,7 @@ Partial Public Class Tran_Documento_Venta_Edit
         Dim TablaResumen As New DataTable
         Dim sTipo As String
         TablaResumen.Columns.Add("codigo_padre", GetType(String))
+        TablaResumen.Columns.Add("descripcion", GetType(String))
         TablaResumen.AcceptChanges()
         Dim codigopadre As String
         Dim DtRow1 As DataRow = Nothing
@@ -57,6 +58,7 @@ Partial Public Class Tran_Documento_Venta_Edit
             If TablaResumen.Select("codigo_padre='" & codigopadre & "'").Length = 0 Then
                 DtRow1 = TablaResumen.NewRow()
                 DtRow1("codigo_padre") = codigopadre
+                DtRow1("descripcion") = DtRow("descripcion")
                 TablaResumen.Rows.Add(DtRow1)
             End If
         Next
@@ -80,7 +82,9 @@ Partial Public Class Tran_Documento_Venta_Edit
             If General.CredencialSistema = General.eCredencial.Ropero Then
                 ' Every occurrence of the size text is removed, so the merged line does not name
                 ' one size.
-                DtRowrese("descripcion") = DtRowrese("descripcion").ToString.Replace(CStr(DtRowrese("talla")), "")
+                If Not IsDBNull(DtRowrese("talla")) AndAlso CStr(DtRowrese("talla")) <> "" Then
+                    DtRowrese("descripcion") = DtRowrese("descripcion").ToString.Replace(CStr(DtRowrese("talla")), "")
+                End If
             Else
                 DtRowrese("descripcion") = DtRow("descripcion")
             End If
