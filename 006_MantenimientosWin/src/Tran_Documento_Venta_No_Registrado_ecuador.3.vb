@@ -110,7 +110,9 @@ Partial Public Class Tran_Documento_Venta_No_Registrado_ecuador
                 Me.txtGlosa.EditValue = _Glosa
             End If
 
-            busGeneral.Filtro = Filtro_almacen
+            If busGeneral.TipoBusqueda <> eBusqueda_Nuevo.TodoPartida AndAlso busGeneral.TipoBusqueda <> eBusqueda_Nuevo.TodoPlan_Contable Then
+                busGeneral.Filtro = Filtro_almacen
+            End If
 
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
