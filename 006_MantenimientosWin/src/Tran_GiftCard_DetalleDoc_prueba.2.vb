@@ -134,10 +134,10 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
                 If AppSettings("redondea_igv_pos") = "S" Then
                     ' Rounds to whole units with Math.Round, which rounds halves to even: quantity
                     ' 2, price 10.25 and 10% discount give 2 * (10.25 - 1.025) = 18.45, stored as
-                    ' 18. The unrounded branch below takes no discount.
+                    ' 18. The unrounded branch below applies the same discount without rounding.
                     Fila.Item("importe_subtotal") = Math.Round((Fila.Item("cantidad") * (Fila.Item("precio_unitario") - ((Fila.Item("porc_descuento") / 100) * Fila.Item("precio_unitario")))))
                 Else
-                    Fila.Item("importe_subtotal") = Fila.Item("cantidad") * Fila.Item("precio_unitario")
+                    Fila.Item("importe_subtotal") = Fila.Item("cantidad") * (Fila.Item("precio_unitario") - ((Fila.Item("porc_descuento") / 100) * Fila.Item("precio_unitario")))
                 End If
                 ' The row is marked exempt here, so the following branch moves the whole subtotal
                 ' to total_inafecto and reports no tax.
@@ -312,20 +312,20 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
                     Else
                         Dim Archivo As Boolean = My.Computer.FileSystem.FileExists(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                         If Archivo = True Then
-                            Me.peFoto.Image = Image.FromFile(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
+                            Mostrar_Foto(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                         Else
                         End If
                     End If
                 Else
                     Dim Archivo As Boolean = My.Computer.FileSystem.FileExists(Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
                     If Archivo = True Then
-                        Me.peFoto.Image = Image.FromFile(Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
+                        Mostrar_Foto(Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
                     Else
                         If Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                         Else
                             Dim Archivo1 As Boolean = My.Computer.FileSystem.FileExists(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                             If Archivo1 = True Then
-                                Me.peFoto.Image = Image.FromFile(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
+                                Mostrar_Foto(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                             Else
                             End If
                         End If
@@ -337,27 +337,27 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
                 Dim Archivo As Boolean = My.Computer.FileSystem.FileExists(Configuration.ConfigurationManager.AppSettings("ruta_productos_pos") & Codigo_Producto & ".JPG")
                 If Archivo = True Then
                     ' Image.FromFile keeps the file open until the image is disposed.
-                    Me.peFoto.Image = Image.FromFile(Configuration.ConfigurationManager.AppSettings("ruta_productos_pos") & Codigo_Producto & ".JPG")
+                    Mostrar_Foto(Configuration.ConfigurationManager.AppSettings("ruta_productos_pos") & Codigo_Producto & ".JPG")
                 Else
                     If Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") = "" Or Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") = "\" Then
                         If Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                         Else
                             Dim Archivo1 As Boolean = My.Computer.FileSystem.FileExists(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                             If Archivo1 = True Then
-                                Me.peFoto.Image = Image.FromFile(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
+                                Mostrar_Foto(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                             Else
                             End If
                         End If
                     Else
                         Dim Archivo1 As Boolean = My.Computer.FileSystem.FileExists(Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
                         If Archivo1 = True Then
-                            Me.peFoto.Image = Image.FromFile(Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
+                            Mostrar_Foto(Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") & Codigo_Generico & ".JPG")
                         Else
                             If Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                             Else
                                 Dim Archivo2 As Boolean = My.Computer.FileSystem.FileExists(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                                 If Archivo2 = True Then
-                                    Me.peFoto.Image = Image.FromFile(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
+                                    Mostrar_Foto(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                                 Else
                                 End If
                             End If
@@ -370,6 +370,12 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             ' of propagating.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
+    End Sub
+
+    Private Sub Mostrar_Foto(ByVal Ruta As String)
+        Dim Anterior As Image = Me.peFoto.Image
+        Me.peFoto.Image = Image.FromFile(Ruta)
+        If Anterior IsNot Nothing Then Anterior.Dispose()
     End Sub
 
     Public Sub Bus_Vendedor()
