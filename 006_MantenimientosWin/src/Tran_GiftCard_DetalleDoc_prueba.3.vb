@@ -30,21 +30,21 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
                 frm.ShowDialog()
             Else
 
-                ' Appending the year, e.g. "05/03/2024", relies on CDate reading day first in the
-                ' current culture. "29/02" fails in non-leap years, and this method has no handler
-                ' for that.
-                If Now.Date > CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/" & Now.Year).Date Then
+                ' The leap year 2000 is appended, e.g. "05/03/2000", relying on CDate reading day
+                ' first in the current culture, and the date is then moved to the current year.
+                ' AddYears turns "29/02" into 28 February in non-leap years.
+                If Now.Date > CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000").AddYears(Now.Year - 2000).Date Then
                     ' When this year's birthday has already passed, days elapsed are compared with
                     ' dias_antes_onomastico_pos. Example: birthday 05/03, today 08/03 gives 3
                     ' days.
-                    If Math.Abs(DateDiff(DateInterval.Day, Now, CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/" & Now.Year))) <= CDbl(ConfigurationManager.AppSettings("dias_antes_onomastico_pos")) Then
+                    If Math.Abs(DateDiff(DateInterval.Day, Now, CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000").AddYears(Now.Year - 2000))) <= CDbl(ConfigurationManager.AppSettings("dias_antes_onomastico_pos")) Then
                         frm.Cumpleanio = busGeneral.Tabla.Rows(0).Item("cumpleanio")
                         frm.ShowDialog()
                     End If
                 Else
                     ' When the birthday is still ahead, days remaining are compared with
                     ' dias_despues_onomastico_pos.
-                    If Math.Abs(DateDiff(DateInterval.Day, CDate((busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/" & Now.Year)), Now)) <= CDbl(ConfigurationManager.AppSettings("dias_despues_onomastico_pos")) Then
+                    If Math.Abs(DateDiff(DateInterval.Day, CDate((busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000")).AddYears(Now.Year - 2000), Now)) <= CDbl(ConfigurationManager.AppSettings("dias_despues_onomastico_pos")) Then
                         frm.Cumpleanio = busGeneral.Tabla.Rows(0).Item("cumpleanio")
                         frm.ShowDialog()
                     End If
@@ -154,7 +154,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             ' ruta_impresion_pos therefore needs a trailing separator, and the file is never
             ' deleted here.
             Dim ArchivoTexto As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim w As StreamWriter = File.CreateText(ArchivoTexto)
+            Using w As StreamWriter = File.CreateText(ArchivoTexto)
 
             For Each Row As DataRow In Tabla_FPV.Rows
                 ' Only rows with a remaining gift card balance print, and each one adds a block to
@@ -191,7 +191,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
 
             Next
 
-            w.Close()
+            End Using
 
             If Imprimir Then
                 ' Shell returns at once. The 3-second sleep gives print time to read the file and
@@ -211,7 +211,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             Dim Ancho As Integer = 40
             Randomize()
             Dim ArchivoTexto As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim w As StreamWriter = File.CreateText(ArchivoTexto)
+            Using w As StreamWriter = File.CreateText(ArchivoTexto)
 
             For Each Row As DataRow In Tabla_FPV.Rows
                 ' Credit notes are identified by the fixed code "004", not by a setting as gift
@@ -243,7 +243,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
 
             Next
 
-            w.Close()
+            End Using
 
             If Imprimir Then
                 Shell("print /d:" & ConfigurationManager.AppSettings("puerto_impresion_pos") & " " & """" & ArchivoTexto & """", AppWinStyle.Hide)
