@@ -38,6 +38,8 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
     ''' </summary>
     Public Sub Imprimir_Ticket(ByVal NroDoc As String, ByVal Imprimir As Boolean)
 
+        Dim Estado_Impresion As IO.StreamWriter = Nothing
+
         Try
 
             Dim Ancho As Integer = 40 '40 Caracteres Tamanho Predeterminado
@@ -51,7 +53,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             ' The Rnd value is appended directly to the configured path, so that setting must end
             ' with a separator. CreateText overwrites any existing file with the same name.
             Dim Nombre_Archivo As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim Estado_Impresion = IO.File.CreateText(Nombre_Archivo)
+            Estado_Impresion = IO.File.CreateText(Nombre_Archivo)
 
             Dim Rows_forma_pagoventa_POS() As DataRow = Tabla_FPV.Select("codigo_forma_pagoventa='001'")
             ' ESC p is the ESC/POS cash-drawer pulse. It is sent only when a payment row has code
@@ -254,6 +256,8 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
 
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        Finally
+            If Estado_Impresion IsNot Nothing Then Estado_Impresion.Dispose()
         End Try
 
 
