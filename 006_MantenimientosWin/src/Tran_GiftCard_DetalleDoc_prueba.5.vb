@@ -31,7 +31,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             ' The folder setting and the file name are joined as plain text, so the configured
             ' path must end in a separator. File.CreateText overwrites, so printing the same
             ' number again replaces the earlier file.
-            Dim sw As StreamWriter = File.CreateText(ConfigurationManager.AppSettings("ruta_impresion_fiscal_pos") & Nombre_Archivo)
+            Using sw As StreamWriter = File.CreateText(ConfigurationManager.AppSettings("ruta_impresion_fiscal_pos") & Nombre_Archivo)
 
             sw.WriteLine("[BOLETA DE VENTA]")
 
@@ -77,10 +77,9 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
                 sw.WriteLine("<Descripcionextra5>=")
                 sw.WriteLine("<Descripcion>=" & Fila("codigo_producto"))
                 sw.WriteLine("<Cantidad>=" & Fila("cantidad"))
-                ' The price is rounded to a whole amount and the text "000" is appended, so 45.60
-                ' is written as "46000". Math.Round without a mode rounds halves to even, so 12.5
-                ' gives "12000".
-                sw.WriteLine("<PrecioUnitario>=" & Math.Round(Precio_Unitario_SIN) & "000")
+                ' The price is written with three implied decimals, so 45.60 is written as "45600"
+                ' and a whole 46 as "46000".
+                sw.WriteLine("<PrecioUnitario>=" & Math.Round(Precio_Unitario_SIN * 1000))
                 ' The tax rate follows the same pattern with "00" appended: an igv of 18 is
                 ' written as "1800".
                 sw.WriteLine("<TasadeImpuestos>=" & Math.Round(CDec(ConfigurationManager.AppSettings("igv"))) & "00")
@@ -134,7 +133,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             If P_Efectivo > 0 Then
                 'Este nro en 1:efectivo 2:cheque 3:tarj. cre/deb 4:tickets 5:vale
                 sw.WriteLine("<Pago_01>=" & "1")
-                sw.WriteLine("<MontoPago_01>=" & Math.Round(P_Efectivo) & "000")
+                sw.WriteLine("<MontoPago_01>=" & Math.Round(P_Efectivo * 1000))
             Else
                 sw.WriteLine("<Pago_01>=" & "")
                 sw.WriteLine("<MontoPago_01>=" & "")
@@ -143,7 +142,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             If P_Cheque > 0 Then
                 'Este nro en 1:efectivo 2:cheque 3:tarj. cre/deb 4:tickets 5:vale
                 sw.WriteLine("<Pago_02>=" & "2")
-                sw.WriteLine("<MontoPago_02>=" & Math.Round(P_Cheque) & "000")
+                sw.WriteLine("<MontoPago_02>=" & Math.Round(P_Cheque * 1000))
             Else
                 sw.WriteLine("<Pago_02>=" & "")
                 sw.WriteLine("<MontoPago_02>=" & "")
@@ -152,7 +151,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             If P_TC > 0 Then
                 'Este nro en 1:efectivo 2:cheque 3:tarj. cre/deb 4:tickets 5:vale
                 sw.WriteLine("<Pago_03>=" & "3")
-                sw.WriteLine("<MontoPago_03>=" & Math.Round(P_TC) & "000")
+                sw.WriteLine("<MontoPago_03>=" & Math.Round(P_TC * 1000))
             Else
                 sw.WriteLine("<Pago_03>=" & "")
                 sw.WriteLine("<MontoPago_03>=" & "")
@@ -165,7 +164,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             If P_Gift > 0 Then
                 'Este nro en 1:efectivo 2:cheque 3:tarj. cre/deb 4:tickets 5:vale
                 sw.WriteLine("<Pago_05>=" & "5")
-                sw.WriteLine("<MontoPago_05>=" & Math.Round(P_Gift) & "000")
+                sw.WriteLine("<MontoPago_05>=" & Math.Round(P_Gift * 1000))
             Else
                 sw.WriteLine("<Pago_05>=" & "")
                 sw.WriteLine("<MontoPago_05>=" & "")
@@ -206,6 +205,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             sw.WriteLine("<Fin>")
 
             sw.Close()
+            End Using
 
         Catch ex As Exception
             ' Any failure while writing is reported only through the alert; the caller gets no
@@ -228,7 +228,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             ' ruta_impresion_pos. These files are not deleted here.
             Nombre_Archivo = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
 
-            Dim sw As StreamWriter = File.CreateText(Nombre_Archivo)
+            Using sw As StreamWriter = File.CreateText(Nombre_Archivo)
 
             ' CABECERA
             sw.WriteLine(ChrW(27) & "!" & Chr(17))
@@ -266,6 +266,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             sw.WriteLine(Chr(27) & "d" & Chr(8))
             sw.WriteLine(Chr(27) & "i")
             sw.Close()
+            End Using
 
 
             If Imprimir Then

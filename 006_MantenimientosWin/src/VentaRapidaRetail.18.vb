@@ -319,9 +319,8 @@ Partial Public Class VentaRapidaRetail
                 archivo.WriteLine("<Descripcionextra5>=")
                 archivo.WriteLine("<Descripcion>=" & row.Item("codigo_producto"))
                 archivo.WriteLine("<Cantidad>=" & row.Item("cantidad"))
-                ' The price is rounded to whole units and "000" is appended, so 12.49 becomes
-                ' "12000" whatever the redondea_igv_pos setting is.
-                archivo.WriteLine("<PrecioUnitario>=" & Math.Round(PrecioImprimir) & "000")
+                ' The price is written with three implied decimals, so 12.49 becomes "12490".
+                archivo.WriteLine("<PrecioUnitario>=" & Math.Round(PrecioImprimir * 1000))
 
                 ' The tax rate is rounded and "00" is appended, so 18 becomes "1800".
                 archivo.WriteLine("<TasadeImpuestos>=" & Math.Round(IGV) & "00")
@@ -379,7 +378,7 @@ Partial Public Class VentaRapidaRetail
             '001   Efectivo                 Efectivo
             If P_Efectivo > 0 Then
                 archivo.WriteLine("<Pago_01>=1")
-                archivo.WriteLine("<MontoPago_01>=" & Math.Round(P_Efectivo) & "000")
+                archivo.WriteLine("<MontoPago_01>=" & Math.Round(P_Efectivo * 1000))
             Else
                 archivo.WriteLine("<Pago_01>=")
                 archivo.WriteLine("<MontoPago_01>=")
@@ -387,7 +386,7 @@ Partial Public Class VentaRapidaRetail
 
             If P_Cheque > 0 Then
                 archivo.WriteLine("<Pago_02>=2")
-                archivo.WriteLine("<MontoPago_02>=" & Math.Round(P_Cheque) & "000")
+                archivo.WriteLine("<MontoPago_02>=" & Math.Round(P_Cheque * 1000))
             Else
                 archivo.WriteLine("<Pago_02>=")
                 archivo.WriteLine("<MontoPago_02>=")
@@ -395,7 +394,7 @@ Partial Public Class VentaRapidaRetail
 
             If P_TC > 0 Then
                 archivo.WriteLine("<Pago_03>=3")
-                archivo.WriteLine("<MontoPago_03>=" & Math.Round(P_TC) & "000")
+                archivo.WriteLine("<MontoPago_03>=" & Math.Round(P_TC * 1000))
             Else
                 archivo.WriteLine("<Pago_03>=")
                 archivo.WriteLine("<MontoPago_03>=")
@@ -408,7 +407,7 @@ Partial Public Class VentaRapidaRetail
 
             If P_Gift > 0 Then
                 archivo.WriteLine("<Pago_05>=5")
-                archivo.WriteLine("<MontoPago_05>=" & Math.Round(P_Gift) & "000")
+                archivo.WriteLine("<MontoPago_05>=" & Math.Round(P_Gift * 1000))
             Else
                 archivo.WriteLine("<Pago_05>=")
                 archivo.WriteLine("<MontoPago_05>=")

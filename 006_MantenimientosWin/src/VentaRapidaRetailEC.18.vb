@@ -259,10 +259,8 @@ Partial Public Class VentaRapidaRetailEC
                 sw.WriteLine("<Descripcionextra5>=")
                 sw.WriteLine("<Descripcion>=" & filas.Item("codigo_producto"))
                 sw.WriteLine("<Cantidad>=" & filas.Item("cantidad"))
-                ' The price is rounded to a whole unit with Math.Round's default to-even rule,
-                ' then "000" is appended. For example 12.50 gives "12000" and 13.50 gives "14000".
-                ' Any cents are lost even when redondea_igv_pos is "S".
-                sw.WriteLine("<PrecioUnitario>=" & Math.Round(precio_uni) & "000")
+                ' The price is written with three implied decimals, so 12.50 gives "12500".
+                sw.WriteLine("<PrecioUnitario>=" & Math.Round(precio_uni * 1000))
                 ' The tax rate is rounded to a whole number and followed by "00", so 18 is written
                 ' as "1800".
                 sw.WriteLine("<TasadeImpuestos>=" & Math.Round(IGV) & "00")
@@ -309,7 +307,7 @@ Partial Public Class VentaRapidaRetailEC
             ' empty.
             If P_Efectivo > 0 Then
                 sw.WriteLine("<Pago_01>=1")
-                sw.WriteLine("<MontoPago_01>=" & Math.Round(P_Efectivo) & "000")
+                sw.WriteLine("<MontoPago_01>=" & Math.Round(P_Efectivo * 1000))
             Else
                 sw.WriteLine("<Pago_01>=")
                 sw.WriteLine("<MontoPago_01>=")
@@ -317,7 +315,7 @@ Partial Public Class VentaRapidaRetailEC
 
             If P_Cheque > 0 Then
                 sw.WriteLine("<Pago_02>=2")
-                sw.WriteLine("<MontoPago_02>=" & Math.Round(P_Cheque) & "000")
+                sw.WriteLine("<MontoPago_02>=" & Math.Round(P_Cheque * 1000))
             Else
                 sw.WriteLine("<Pago_02>=")
                 sw.WriteLine("<MontoPago_02>=")
@@ -325,7 +323,7 @@ Partial Public Class VentaRapidaRetailEC
 
             If P_TC > 0 Then
                 sw.WriteLine("<Pago_03>=3")
-                sw.WriteLine("<MontoPago_03>=" & Math.Round(P_TC) & "000")
+                sw.WriteLine("<MontoPago_03>=" & Math.Round(P_TC * 1000))
             Else
                 sw.WriteLine("<Pago_03>=")
                 sw.WriteLine("<MontoPago_03>=")
@@ -336,7 +334,7 @@ Partial Public Class VentaRapidaRetailEC
 
             If P_Gift > 0 Then
                 sw.WriteLine("<Pago_05>=5")
-                sw.WriteLine("<MontoPago_05>=" & Math.Round(P_Gift) & "000")
+                sw.WriteLine("<MontoPago_05>=" & Math.Round(P_Gift * 1000))
             Else
                 sw.WriteLine("<Pago_05>=")
                 sw.WriteLine("<MontoPago_05>=")
