@@ -242,10 +242,11 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
                     det.Codigo_Moneda = row.Item("codigo_moneda")
                     det.Tipo_Cambio = ConfigurationManager.AppSettings("tipo_cambio_pos")
                     ' Format "n" trims the amount to the culture's number format, usually two
-                    ' decimals, before it turns back into a Decimal. For example, 1000 / 3 gives
-                    ' 333.33 per instalment, so the three add up to 999.99. With redondea_igv_pos
-                    ' = "S" each instalment is 333.
+                    ' decimals, before it turns back into a Decimal. The last instalment takes
+                    ' whatever remains, so 1000 / 3 gives 333.33, 333.33 and 333.34. With
+                    ' redondea_igv_pos = "S" the instalments are 333, 333 and 334.
                     det.Importe = CType(Format(Monto_Cuota, "n"), Decimal)
+                    If i = row.Item("tarjeta_cuotas") - 1 Then det.Importe = row.Item("importe") - (Nro_Cuota - 1) * det.Importe
                     det.Codigo_Forma_PagoVenta = row.Item("codigo_forma_pagoventa")
                     Lista.Add(det)
                 Next
@@ -356,7 +357,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
         If ConfigurationManager.AppSettings("flag_gift_card_no_bv_ft_pos") = "S" Then
             Forma_Pago_Venta("000")
         Else
-            Dim FM As New FacturaBoletaDocManual
+            Using FM As New FacturaBoletaDocManual
             FM.ShowDialog()
             ' Tag "1" means a receipt type was chosen. Any code other than "000", "001" or "002"
             ' takes no action.
@@ -377,6 +378,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             Else
                 Validar_Panel_Producto(False, 0)
             End If
+            End Using
         End If
     End Sub
 

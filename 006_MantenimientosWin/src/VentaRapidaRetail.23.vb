@@ -31,9 +31,8 @@ Partial Public Class VentaRapidaRetail
                 Dim aux_dias As Integer = 0
                 Dim importe_cuota As Decimal = 0
                 If System.Configuration.ConfigurationManager.AppSettings("redondea_igv_pos") = "S" Then
-                    ' Rounds to a whole amount, with ties going to the even number, so the
-                    ' installments may not add up to the total. For example, 100 / 3 = 33.33 gives
-                    ' 33, and three installments make 99.
+                    ' Rounds to a whole amount, with ties going to the even number. For example,
+                    ' 100 / 3 = 33.33 gives 33, 33 and, as the last takes the rest, 34.
                     importe_cuota = Math.Round((fila("importe") / fila("tarjeta_cuotas")))
                 Else
                     importe_cuota = (fila("importe") / fila("tarjeta_cuotas"))
@@ -60,6 +59,7 @@ Partial Public Class VentaRapidaRetail
                     ' The amount passes through the "n" number format (two decimals) before it is
                     ' assigned.
                     Be1.Importe = Format(importe_cuota, "n")
+                    If i = CInt(fila("tarjeta_cuotas") - 1) Then Be1.Importe = fila("importe") - (aux - 1) * Be1.Importe
                     Be1.Codigo_Forma_PagoVenta = fila("codigo_forma_pagoventa")
 
                     lista.Add(Be1)

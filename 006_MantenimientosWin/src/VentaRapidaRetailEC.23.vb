@@ -31,8 +31,8 @@ Partial Public Class VentaRapidaRetailEC
                 Dim Cuota_Importe As Decimal = 0
                 If ConfigurationManager.AppSettings("redondea_igv_pos") = "S" Then
                     ' Math.Round with no digit count rounds to a whole number, with midpoints
-                    ' going to the even value. So 100 over 3 gives 33 per instalment, and every
-                    ' instalment carries that same amount.
+                    ' going to the even value. So 100 over 3 gives 33, 33 and, as the last takes
+                    ' the rest, 34.
                     Cuota_Importe = Round(R("importe") / R("tarjeta_cuotas"))
                 Else
                     Cuota_Importe = R("importe") / R("tarjeta_cuotas")
@@ -52,6 +52,7 @@ Partial Public Class VentaRapidaRetailEC
                     ' The amount goes through a culture-formatted string with two decimals, so
                     ' 33.3333 becomes 33.33.
                     BEDetalle.Importe = Format(Cuota_Importe, "n")
+                    If j = R("tarjeta_cuotas") - 1 Then BEDetalle.Importe = R("importe") - (Cuota - 1) * BEDetalle.Importe
                     BEDetalle.Codigo_Forma_PagoVenta = R("codigo_forma_pagoventa")
 
                     Detalle.Add(BEDetalle)

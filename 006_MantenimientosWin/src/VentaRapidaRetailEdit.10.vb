@@ -103,7 +103,7 @@ Partial Public Class VentaRapidaRetailEdit
                 If ConfigurationManager.AppSettings("redondea_igv_pos") = "S" Then
                     ' With redondea_igv_pos set to "S", each instalment is rounded to whole units
                     ' using Math.Round's default to-even rule. For example, 100 over 3 instalments
-                    ' gives 33 each, so the three add up to 99 while Importe_Total stays 100.
+                    ' gives 33, 33 and, as the last takes the rest, 34.
                     importe_cuota = Math.Round(row_Forma_Pago("importe") / row_Forma_Pago("tarjeta_cuotas"))
                 Else
                     importe_cuota = row_Forma_Pago("importe") / row_Forma_Pago("tarjeta_cuotas")
@@ -126,6 +126,7 @@ Partial Public Class VentaRapidaRetailEdit
                     ' The "n" format keeps two decimals, so 33.3333 becomes "33.33" before it is
                     ' assigned.
                     BE_Detalle.Importe = Format(importe_cuota, "n")
+                    If i = row_Forma_Pago("tarjeta_cuotas") - 1 Then BE_Detalle.Importe = row_Forma_Pago("importe") - (Contador - 1) * BE_Detalle.Importe
                     BE_Detalle.Codigo_Forma_PagoVenta = row_Forma_Pago("codigo_forma_pagoventa")
                     List_Detalle.Add(BE_Detalle)
                 Next

@@ -132,8 +132,7 @@ Partial Public Class VentaRapidaRetailEditLocal
                 Dim Monto_Cuota As Decimal = 0
 
                 ' With rounding on, Math.Round rounds to a whole unit, halves to even: 100.00 in 3
-                ' instalments gives 33 each. The instalments then add up to 99, not the 100.00
-                ' kept in Importe_Total.
+                ' instalments gives 33, 33 and, as the last takes the rest, 34.
                 If ConfigurationManager.AppSettings("redondea_igv_pos") = "S" Then
                     Monto_Cuota = Math.Round(fila("importe") / fila("tarjeta_cuotas"))
                 Else
@@ -156,6 +155,7 @@ Partial Public Class VentaRapidaRetailEditLocal
                     tClasse2.Codigo_Moneda = fila("codigo_moneda")
                     tClasse2.Tipo_Cambio = Tipo_Cambio_Back
                     tClasse2.Importe = Format(Monto_Cuota, "n")
+                    If k = fila("tarjeta_cuotas") - 1 Then tClasse2.Importe = fila("importe") - (fecha - 1) * tClasse2.Importe
                     tClasse2.Codigo_Forma_PagoVenta = fila("codigo_forma_pagoventa")
 
                     tColleccion2.Add(tClasse2)
