@@ -116,6 +116,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             ' When the payment form is closed without confirming, nothing is saved.
             Validar_Panel_Producto(False, 0)
         End If
+        FPV.Dispose()
 
     End Sub
 #End Region
@@ -164,6 +165,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
                             Imprimir_Ticket_Nota_Credito_Aplicar(False)
                     End Select
                 End If
+                Nota_Credito.Dispose()
             End If
 
             Dim Gift_Card_Alerta As Mensaje_Confirmacion
@@ -191,6 +193,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
                             Imprimir_Ticket_Gift_Card_Aplicar(False)
                     End Select
                 End If
+                Gift_Card_Alerta.Dispose()
             End If
 
             ' The gift card ticket is always offered, whatever the payment methods.
@@ -206,6 +209,7 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
                         Imprimir_Ticket_Gift_POS(False)
                 End Select
             End If
+            imp_pos_d.Dispose()
         Else
             If Me.BE.Codigo_Documento = "001" Then
                 ' Setting flag_no_ticket_ft_pos to "S" suppresses the sale ticket for document
