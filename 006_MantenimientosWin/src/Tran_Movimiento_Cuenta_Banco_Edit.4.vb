@@ -251,6 +251,8 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_Edit
             End If
         End If
 
+        frm.Dispose()
+
         ' After this every row is Unchanged, so RowState can no longer tell added lines from
         ' edited ones.
         TB.AcceptChanges()

@@ -352,6 +352,7 @@ Partial Public Class Tran_Voucher_Edit
                 End If
             End If
         End If
+        Detalle.Dispose()
     End Sub
     ''' <summary>
     ''' Shows a preview only for a voucher that has been saved (_Id_Registro &gt; 0). An unsaved
