@@ -190,8 +190,8 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_Edit
 
                 If BE.Codigo_Moneda = "01" Then
 
-                    Det.Importe_Soles = Format(dr.Item("importe"), "n")
-                    Det.Importe_Dolares = Format(Format(dr.Item("importe"), "n") / BE_Vou.Tipo_Cambio, "n")
+                    Det.Importe_Soles = Format(Math.Abs(dr.Item("importe")), "n")
+                    Det.Importe_Dolares = Format(Format(Math.Abs(dr.Item("importe")), "n") / BE_Vou.Tipo_Cambio, "n")
 
                     If dr.Item("dh") = "H" Then
                         ' Totals use the absolute amount, so only the "dh" column decides which
