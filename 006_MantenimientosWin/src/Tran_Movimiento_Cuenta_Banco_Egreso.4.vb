@@ -170,8 +170,8 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_Egreso
                 End If
 
                 If BE_Mov_Ban.Codigo_Moneda = "01" Then
-                    BE_Vou_Det_Egre.Importe_Soles = Format(Fila("importe"), "n")
-                    BE_Vou_Det_Egre.Importe_Dolares = Format(CDec(Format(Fila("importe"), "n")) / BE_Vou.Tipo_Cambio, "n")
+                    BE_Vou_Det_Egre.Importe_Soles = Format(Math.Abs(Fila("importe")), "n")
+                    BE_Vou_Det_Egre.Importe_Dolares = Format(CDec(Format(Math.Abs(Fila("importe")), "n")) / BE_Vou.Tipo_Cambio, "n")
 
                     ' Any dh value other than "H" is counted on the debit side.
                     If Fila("dh") = "H" Then
