@@ -35,7 +35,7 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_Egreso
                 ' Rows whose period reads as closed are skipped without adding anything to
                 ' Msje_Error, so the success alert can still appear when some rows were not
                 ' posted.
-                If Not Libro_Contable_Cierre_Anio_BL.Obtener_Periodo_Cerrado(CDate(GridView1.GetFocusedRowCellValue("fecha")).Year, CDate(GridView1.GetFocusedRowCellValue("fecha")).Month, ConfigurationManager.AppSettings("codigo_libro_egreso")) = "S" Then
+                If Not Libro_Contable_Cierre_Anio_BL.Obtener_Periodo_Cerrado(CDate(row("fecha")).Year, CDate(row("fecha")).Month, ConfigurationManager.AppSettings("codigo_libro_egreso")) = "S" Then
 
                     ' Grabar_Voucher runs before Contabiliza, which receives BE_Vou, so keep this
                     ' order for every row.

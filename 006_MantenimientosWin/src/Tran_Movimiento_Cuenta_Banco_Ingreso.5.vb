@@ -19,7 +19,7 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_Ingreso
 
         Try
             For Each Reg As DataRow In Filas
-                If Libro_Contable_Cierre_Anio_BL.Obtener_Periodo_Cerrado(CDate(GridView1.GetFocusedRowCellValue("fecha")).Year, CDate(GridView1.GetFocusedRowCellValue("fecha")).Month, Configuration.ConfigurationManager.AppSettings("codigo_libro_ingreso")) <> "S" Then
+                If Libro_Contable_Cierre_Anio_BL.Obtener_Periodo_Cerrado(CDate(Reg("fecha")).Year, CDate(Reg("fecha")).Month, Configuration.ConfigurationManager.AppSettings("codigo_libro_ingreso")) <> "S" Then
 
                     Grabar_Voucher(Reg("codigo_banco"), Reg("cuenta_banco"), Reg("movimiento"), Reg("fecha"), Reg("descripcion"))
                     Movimiento_Cuenta_Banco_BL.Contabiliza(Reg("codigo_banco"), Reg("cuenta_banco"),
