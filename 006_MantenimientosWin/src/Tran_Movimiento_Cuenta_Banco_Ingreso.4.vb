@@ -153,8 +153,8 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_Ingreso
 
 
                 If BE_Mov_Cta_Banco.Codigo_Moneda = "01" Then
-                    BE_Vou_Det.Importe_Soles = Format((DTR.Item("importe")), "n")
-                    BE_Vou_Det.Importe_Dolares = Format((CDec(Format((DTR.Item("importe")), "n")) / BE_Vou.Tipo_Cambio), "n")
+                    BE_Vou_Det.Importe_Soles = Format(Math.Abs(DTR.Item("importe")), "n")
+                    BE_Vou_Det.Importe_Dolares = Format((CDec(Format(Math.Abs(DTR.Item("importe")), "n")) / BE_Vou.Tipo_Cambio), "n")
                     If DTR.Item("dh") = "H" Then
                         ' Totals add the absolute amount, so the side is decided only by "dh" and
                         ' never by the sign of importe.
