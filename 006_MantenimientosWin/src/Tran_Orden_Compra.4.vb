@@ -23,7 +23,7 @@ Partial Public Class Tran_Orden_Compra
             If BandedGridView1.GetFocusedRowCellValue("idorden") > 0 Then
 
                 For Each ChildForm As Form In MdiParent.MdiChildren
-                    If ChildForm.Tag = "ORDEN-COMPRA-" & BandedGridView1.GetFocusedRowCellValue("idorden") Then
+                    If ChildForm.Tag = "OC_" & BandedGridView1.GetFocusedRowCellValue("idorden") Then
                         ChildForm.Focus()
                         Exit Sub
                     End If
@@ -287,13 +287,12 @@ Partial Public Class Tran_Orden_Compra
                 For Each dr As DataRow In dtdetalle.Rows
                     cuenta_contable = IIf(IsDBNull(dr("cuenta")), "", dr("cuenta"))
                     ' This also sets the approval group that ppto() hands to EnvioAprobacion. The
-                    ' group used is the one left by the last detail line read.
-                    BEAprobacionCuentaContable = Aprobaciones_BL.buscarCuentaContable(cuenta_contable)
+                    ' group used is the one from the last detail line read that has a group.
+                    Dim BECuenta As Aprobaciones_BE.AprobacionCuentaContable_BE = Aprobaciones_BL.buscarCuentaContable(cuenta_contable)
 
-                    If BEAprobacionCuentaContable.Idgrupo_aprobacion > 0 Then
+                    If BECuenta.Idgrupo_aprobacion > 0 Then
+                        BEAprobacionCuentaContable = BECuenta
                         existe_aprobador = True
-                    Else
-                        existe_aprobador = False
                     End If
                 Next
 
