@@ -15,7 +15,7 @@ Partial Public Class Tran_Orden_Compra
                  ' An editor already open for this order is focused instead of opening a second
                  ' one.
                  For Each frmchild As Form In Me.MdiParent.MdiChildren
-                    If frmchild.Tag = "ORDEN-COMPRA-" & BandedGridView1.GetFocusedRowCellValue("idorden") Then
+                    If frmchild.Tag = "OC" & "_" & BandedGridView1.GetFocusedRowCellValue("idorden") Then
                         frmchild.Focus()
                         Exit Sub
                     End If
@@ -126,6 +126,7 @@ Partial Public Class Tran_Orden_Compra
                             ' Checked before Nuevo, so no order is created for an import in state
                             ' 15, which is reported as closed.
                             If beImp.Codigo_estado = "15" Then
+                                idimportacion = 0
                                 AlertControl1.Show(Me, "Proceso denegado", "No puede crear una OC complementaria para una Importación Cerrada.", "", My.Resources.problema)
                                 Exit Sub
                             End If
@@ -253,6 +254,7 @@ Partial Public Class Tran_Orden_Compra
                 AlertControl1.Show(Me, "Proceso denegado", "Tiene que seleccionar una Orden.", "", My.Resources.problema)
             End If
         Catch ex As Exception
+            idimportacion = 0
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
@@ -262,10 +264,8 @@ Partial Public Class Tran_Orden_Compra
         'Integramos esta OC a la Importación
         Dim drDok As DataRow, dtDetCostos As New DataTable, dt As New DataTable, drDetDocumento As DataRow, drDetOC As DataRow, dtDetOC As New DataTable
         dtDetCostos = TelviZo.BusinessLogic.Compra_Orden_BL.ObtenerCostoRecepcionadoSolesyDolaresPorOC(BEx.IdOrden)
-        ' Only orders marked 'E' match this filter. For any other value FirstOrDefault returns
-        ' Nothing and the row copy below throws into clonar's handler, after the clone has already
-        ' been saved.
-        dt = TelviZo.BusinessLogic.Compra_Orden_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.local_exterior='E' and idorden= " & BEx.IdOrden)
+        ' The new order is read back by its id, whether it is local or foreign.
+        dt = TelviZo.BusinessLogic.Compra_Orden_BL.Listar_Todos_Cabecera(Nothing, Nothing, "idorden= " & BEx.IdOrden)
         drDok = dt.Select.FirstOrDefault
         drcompras = Nothing
         drcompras = TBCompras.NewRow
@@ -290,7 +290,7 @@ Partial Public Class Tran_Orden_Compra
 
         drcompras.Item("unidad_solicitada") = drDok.Item("unidad_solicitada")
         drcompras.Item("unidad_recepcionada") = drDok.Item("unidad_recepcionada")
-        drcompras.Item("NroOrdenOrigen") = drDok.Item("unidad_recepcionada")
+        drcompras.Item("NroOrdenOrigen") = TelviZo.BusinessLogic.Compra_Orden_BL.Obtener_Cabecera(BandedGridView1.GetFocusedRowCellValue("idorden")).Numero_Orden
         drcompras.Item("tipo_cambio") = 0.0
 
         TBCompras.Rows.Add(drcompras)
