@@ -12,6 +12,7 @@ Partial Public Class Tran_Orden_Compra
                 Dim frm As Object = New EdicionRapidaOC
                 frm.idorden = BandedGridView1.GetFocusedRowCellValue("idorden")
                 frm.Showdialog()
+                frm.Dispose()
                 ' Reloads after the modal dialog closes, whatever the user did in it, so the grid
                 ' shows the edited order.
                 Actualizar()
