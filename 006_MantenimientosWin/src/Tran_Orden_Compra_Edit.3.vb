@@ -196,9 +196,10 @@ Partial Public Class Tran_Orden_Compra_Edit
                         fila1.Item("centro_costo") = X1("centro_costo")
                         fila1.Item("porcentaje") = X1("porcentaje")
                         fila1.Item("peso") = X1("peso")
-                        ' This is the whole line amount, price times quantity, not divided by
-                        ' percentage. Only the GALLERO pass below splits it.
+                        ' This is the line amount, price times quantity, split by percentage when
+                        ' one is given. The GALLERO pass below recalculates it.
                         fila1.Item("importe") = IIf(IsDBNull(X("importe")), 0, X("importe")) * IIf(IsDBNull(X("cantidad")), 0, X("cantidad"))
+                        If Not IsDBNull(X1("porcentaje")) Then fila1.Item("importe") = fila1.Item("importe") * (X1("porcentaje") / 100)
                         TB_Dist.Rows.Add(fila1)
                     Next
                 End If
@@ -267,7 +268,9 @@ Partial Public Class Tran_Orden_Compra_Edit
         ' Every accepted pick reopens the dialog by calling this method again, so the user can
         ' keep adding products until the dialog closes without Tag "1". Each round adds one level
         ' of call depth, and Actualizar_Labels runs at every level.
-        If frm.Tag = 1 Then Producto()
+        Dim otraVez As Boolean = (frm.Tag = 1)
+        frm.Dispose()
+        If otraVez Then Producto()
     End Sub
 
     Public Sub Actualizar(ByVal codigo_producto As String, ByVal calcula_PU As String)
