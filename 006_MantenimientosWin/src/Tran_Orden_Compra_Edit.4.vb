@@ -49,10 +49,10 @@ Partial Public Class Tran_Orden_Compra_Edit
 
         If incluye = "S" Then
             txtTotal.EditValue = SubTotal + Inafecto
-            ' Prices include tax, so the base is backed out of the total: 118 with IGV 18 gives
+            ' Prices include tax, so the base is backed out of the taxed amount: 118 with IGV 18 gives
             ' subtotal 100 and tax 18.
-            txtSubTotal.EditValue = txtTotal.EditValue / (1 + (IGV / 100))
-            txtImpuesto.EditValue = txtSubTotal.EditValue * (IGV / 100)
+            txtSubTotal.EditValue = IIf(rgLocalExterior.EditValue = "L", SubTotal / (1 + (IGV / 100)), SubTotal)
+            txtImpuesto.EditValue = IIf(rgLocalExterior.EditValue = "L", txtSubTotal.EditValue * (IGV / 100), 0)
             ' Perception is added after subtotal and tax are derived, so it never enters the tax
             ' base.
             txtTotal.EditValue += IIf(txtPercepcion.EditValue = Nothing, 0, txtPercepcion.EditValue)
