@@ -181,7 +181,7 @@ Partial Public Class Tran_Orden_Compra_Edit
 
         ' With costing type "2" on a foreign order, dtProv must already hold the supplier's import
         ' costing rows. An empty table blocks saving and clears the percentage label.
-        If ConfigurationManager.AppSettings("idTipo_Costeo_importacion").ToString = "2" And rgLocalExterior.EditValue = "E" Then
+        If ConfigurationManager.AppSettings("idTipo_Costeo_importacion") = "2" And rgLocalExterior.EditValue = "E" Then
             If busProveedor.Codigo <> Nothing Then
                 If dtProv.Rows.Count = 0 Then
                     lblPorcentaje.Text = ""
@@ -233,7 +233,7 @@ Partial Public Class Tran_Orden_Compra_Edit
         If General.CredencialSistema = General.eCredencial.Telvizo Then
             ' The budget month may not be earlier than the issue month. For an order issued in May
             ' (5), months 1 to 4 are refused.
-            If cboMesesCC.EditValue < deFechaEmision.DateTime.Month Then
+            If Val(cboMesesCC.EditValue) <> 0 AndAlso cboMesesCC.EditValue < deFechaEmision.DateTime.Month Then
                 AlertControl1.Show(Me, "Proceso denegado", "No puede seleccionar un Mes con Presupuesto cerrado.", "", My.Resources.problema)
                 Return False
             End If

@@ -116,7 +116,7 @@ Partial Public Class Tran_Orden_Compra_Edit
             End If
             ' An empty setting means costing type 1 and no shipment controls. Any other value must
             ' parse as an integer, or Integer.Parse throws here.
-            If (ConfigurationManager.AppSettings("idTipo_Costeo_importacion").ToString = "") Then
+            If (ConfigurationManager.AppSettings("idTipo_Costeo_importacion") = "") Then
                 rgCosteoImportacion.EditValue = 1
 
             Else
