@@ -26,6 +26,7 @@ Partial Public Class Tran_Orden_Compra_Edit
             rgCosteoImportacion.Visible = False
             cbTipoEmbarque.Visible = False
             lblPorcentaje.Text = ""
+            vencimiento()
 
         ElseIf rgLocalExterior.EditValue = "E" Then '===================EXTERIOR
 
@@ -38,6 +39,7 @@ Partial Public Class Tran_Orden_Compra_Edit
             lblPorcentaje.Visible = True
             lblTipoCosteoImportacion.Visible = True
             rgCosteoImportacion.Visible = True
+            cbTipoEmbarque.Visible = True
 
             ' The interface checkbox can be changed only while flag_enviado_torbetor is "N".
             If flag_enviado_torbetor = "N" Then
@@ -355,7 +357,7 @@ Partial Public Class Tran_Orden_Compra_Edit
         For Each r In q
             cantidad2 = r.cantidad
             nuevaCantida += cantidad2
-            For Each r2 In q2
+            For Each r2 In q2.Where(Function(x) x.idalmacen_origen = r.idalmacen)
                 cantidad2 -= r2.cantidad
 
                 cantidadDistribuida += r2.cantidad
@@ -367,6 +369,7 @@ Partial Public Class Tran_Orden_Compra_Edit
             End If
         Next
 
+        Return retorno
     End Function
 
 End Class
