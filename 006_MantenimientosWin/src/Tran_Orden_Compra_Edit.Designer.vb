@@ -424,7 +424,7 @@ Partial Class Tran_Orden_Compra_Edit
         Me.btnAdjuntar.CaptionAlignment = DevExpress.XtraBars.BarItemCaptionAlignment.Bottom
         Me.btnAdjuntar.Glyph = My.Resources.Resources.folder_full1
         Me.btnAdjuntar.Id = 101
-        Me.btnAdjuntar.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F8)
+        Me.btnAdjuntar.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F11)
         Me.btnAdjuntar.LargeGlyph = My.Resources.Resources.folder_full1
         Me.btnAdjuntar.Name = "btnAdjuntar"
         '
