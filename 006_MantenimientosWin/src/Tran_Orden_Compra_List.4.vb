@@ -25,7 +25,7 @@ Partial Public Class Tran_Orden_Compra_List
             If BandedGridView1.GetFocusedRowCellValue("idorden") > 0 Then
 
                 For Each frm As Form In MdiParent.MdiChildren
-                    If frm.Tag = "ORDEN-COMPRA" & "-" & BandedGridView1.GetFocusedRowCellValue("idorden") Then
+                    If frm.Tag = "OC_" & BandedGridView1.GetFocusedRowCellValue("idorden") Then
                         frm.Focus()
                         Exit Sub
                     End If
@@ -295,14 +295,15 @@ Partial Public Class Tran_Orden_Compra_List
                 Dim cuenta As String = ""
                 tbOC_D = Compra_Orden_BL.Listar_Todos_Detalles(BandedGridView1.GetFocusedRowCellValue("idorden"))
                 For Each drDetalle As DataRow In tbOC_D.Rows
-                    ' Each detail row overwrites both aprobacionPPTO and
-                    ' BEAprobacionCuentaContable, so only the last row's account decides whether
-                    ' budget approval is needed. Its Idgrupo_aprobacion is what ppto() then passes
-                    ' to the dialog. Blank or DBNull accounts are looked up as "".
+                    ' The loop stops at the first detail row whose account needs budget approval,
+                    ' so BEAprobacionCuentaContable keeps that row's account. Its
+                    ' Idgrupo_aprobacion is what ppto() then passes to the dialog. Blank or DBNull
+                    ' accounts are looked up as "".
                     cuenta = IIf(IsDBNull(drDetalle("cuenta")), "", drDetalle("cuenta"))
                     BEAprobacionCuentaContable = Aprobaciones_BL.buscarCuentaContable(cuenta)
                     If BEAprobacionCuentaContable.Idgrupo_aprobacion > 0 Then
                         aprobacionPPTO = True
+                        Exit For
                     Else
                         aprobacionPPTO = False
                     End If
