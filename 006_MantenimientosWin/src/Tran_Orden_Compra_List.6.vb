@@ -15,7 +15,7 @@ Partial Public Class Tran_Orden_Compra_List
             If BandedGridView1.GetFocusedRowCellValue("idorden") > 0 Then
                 Dim xForm As Form
                 For Each xForm In Me.MdiParent.MdiChildren
-                    If xForm.Tag = "ORDEN-COMPRA-" & BandedGridView1.GetFocusedRowCellValue("idorden") Then
+                    If xForm.Tag = "OC_" & BandedGridView1.GetFocusedRowCellValue("idorden") Then
                         xForm.Focus() : Exit Sub
                     End If
                 Next xForm
