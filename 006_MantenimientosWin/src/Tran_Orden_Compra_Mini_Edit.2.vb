@@ -194,7 +194,7 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
     Private Sub btnAprobar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAprobar.ItemClick
         ' Only a saved order (Id_Registro > 0) can be sent for approval.
         If Id_Registro > 0 Then
-            Dim Aprobacion As New EnvioAprobacion
+            Using Aprobacion As New EnvioAprobacion
             Aprobacion.ShowDialog()
 
 
@@ -204,6 +204,7 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
                 Compra_Orden_BL.envioAprobacion(Id_Registro, Aprobacion.codigo_usuario, IdAuditoria)
 
             End If
+            End Using
 
         Else
             Me.AlertControl1.Show(Me, "Denegado", "Debe guardar el documento", "", My.Resources.problema)
