@@ -127,9 +127,9 @@ Partial Public Class Tran_Orden_Compra_Edit
                     Text = Text + " - Atendida"
                 End If
 
-                ' Orders that are cancelled (state "05") or approved lose save, new, edit and delete.
-                ' and approve. In VB, And binds tighter than Or.
-                If BE.Codigo_Estado = "05" Or BE.Flag_Aprobado = "S" Or BE.Codigo_Estado = "10" And BE.Codigo_Estado = "03" Then
+                ' Orders that are cancelled (state "05"), approved or attended ("10") lose save, new, edit
+                ' and delete.
+                If BE.Codigo_Estado = "05" Or BE.Flag_Aprobado = "S" Or BE.Codigo_Estado = "10" Then
                     btnGrabar.Enabled = False
                     btnNuevo.Enabled = False
                     btnEditar.Enabled = False

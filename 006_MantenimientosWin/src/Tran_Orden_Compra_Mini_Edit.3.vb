@@ -148,9 +148,9 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
                     Text = Text + " - Atendida"
                 End If
 
-                ' Orders that are cancelled (state "05") or approved lose save, new, edit, delete
-                ' and approve. In VB, And binds tighter than Or.
-                If BE.Codigo_Estado = "05" Or BE.Flag_Aprobado = "S" Or BE.Codigo_Estado = "10" And BE.Codigo_Estado = "03" Then
+                ' Orders that are cancelled (state "05"), approved or attended ("10") lose save, new,
+                ' edit, delete and approve.
+                If BE.Codigo_Estado = "05" Or BE.Flag_Aprobado = "S" Or BE.Codigo_Estado = "10" Then
                     btnGrabar.Enabled = False
                     btnNuevo.Enabled = False
                     btnEditar.Enabled = False
@@ -304,20 +304,20 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
             If Not IsDBNull(fila.Item("precio_unitario")) Then
                 If fila.Item("precio_unitario") > 0 Then
                     If General.CredencialSistema = 111 Then
-                        Dim equivalencia As Decimal = 0
+                        Dim equivalencia As Decimal = fila.Item("precio_unitario")
                         TBPresentaciones = Unidad_Medida_BL.ListaDetalles(fila.Item("codigo_unimed"))
                         If TBPresentaciones.Rows.Count > 0 Then
                             For Each presentacion As DataRow In TBPresentaciones.Rows
                                 If presentacion("flag_predeterminado") <> "S" Then
                                     ' For credential 111 the price is for the larger presentation.
                                     ' For example, 120 / factor 12 gives 10 per unit. The discount
-                                    ' is still taken from the full price. With no non-default
-                                    ' presentation, equivalencia stays 0.
+                                    ' is taken from the per-unit price. With no non-default
+                                    ' presentation, equivalencia stays the full price.
                                     equivalencia = fila.Item("precio_unitario") / presentacion("factor_alm_multiplica_por")
                                 End If
                             Next
                         End If
-                        fila.Item("importe_total") = (fila.Item("cantidad")) * (equivalencia - (fila.Item("porc_descuento") / 100) * fila.Item("precio_unitario"))
+                        fila.Item("importe_total") = (fila.Item("cantidad")) * (equivalencia - (fila.Item("porc_descuento") / 100) * equivalencia)
                     Else
                         ' For example, 5 × (20 − 10% of 20) = 90.
                         fila.Item("importe_total") = (fila.Item("cantidad")) * (fila.Item("precio_unitario") - (fila.Item("porc_descuento") / 100) * fila.Item("precio_unitario"))
