@@ -340,7 +340,7 @@ Partial Public Class Tran_Productos_Edit
 
             Me.Centro_costo = ""
             Me.Codigo_almacen = cboAlmacen.Codigo
-            Me.Fecha_entrega = Me.deFechaEntrega.EditValue
+            If IsDate(Me.deFechaEntrega.EditValue) Then Me.Fecha_entrega = Me.deFechaEntrega.EditValue
             Me.Filtro_busqueda = Me.txtFlitro.EditValue
             ' "1=1" selects every distribution row as an array.
             Me.FilasCC = Me.TBCentroCosto.Select("1=1")
