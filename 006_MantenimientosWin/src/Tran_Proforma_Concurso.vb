@@ -106,20 +106,22 @@ Public Class Tran_Proforma_Concurso
             If e.DataField.FieldName = "flag_aprobado" Then
                 If e.Editor.EditValue = "S" Then
                     For fila As Integer = 0 To ds.RowCount - 1
-                        ' Every row gets the sum of cantidad over the whole cell. For example,
-                        ' rows of 3 and 5 both get 8, so the Max summary shows 8.
+                        ' Every row gets its own cantidad. For example, rows of 3 and 5 get 3
+                        ' and 5, so the Max summary shows 5.
                         Dim cantidad_aprobada As Decimal = 0
                         For i As Integer = 0 To ds.RowCount - 1
-                            cantidad_aprobada += ds.GetValue(i, "cantidad")
+                            If i = fila Then cantidad_aprobada += ds.GetValue(i, "cantidad")
                         Next
                         ds.SetValue(fila, "flag_aprobado", e.Editor.EditValue)
                         ds.SetValue(fila, "obs", "")
                         ds.SetValue(fila, "cantidad_aprobada", cantidad_aprobada)
                     Next
                 Else
-                    ds.SetValue(0, "flag_aprobado", e.Editor.EditValue)
-                    ds.SetValue(0, "obs", "")
-                    ds.SetValue(0, "cantidad_aprobada", 0.0)
+                    For fila As Integer = 0 To ds.RowCount - 1
+                        ds.SetValue(fila, "flag_aprobado", e.Editor.EditValue)
+                        ds.SetValue(fila, "obs", "")
+                        ds.SetValue(fila, "cantidad_aprobada", 0.0)
+                    Next
                 End If
 
             ElseIf e.DataField.FieldName = "idpersona" Then
@@ -127,9 +129,9 @@ Public Class Tran_Proforma_Concurso
                 For fila As Integer = 0 To ds.RowCount - 1
                     Dim cantidad_aprobada As Decimal = 0
                     For i As Integer = 0 To ds.RowCount - 1
-                        cantidad_aprobada += ds.GetValue(i, "cantidad")
+                        If i = fila Then cantidad_aprobada += ds.GetValue(i, "cantidad")
                     Next
-                    ds.SetValue(fila, "flag_aprobado", True)
+                    ds.SetValue(fila, "flag_aprobado", "S")
                     ds.SetValue(fila, "cantidad_aprobada", cantidad_aprobada)
                 Next
             Else
@@ -359,6 +361,7 @@ Public Class Tran_Proforma_Concurso
         If frm.Respuesta = False Then Exit Sub
 
         Try
+            Dim hayError As Boolean = False
             For Each f As DataRow In TB.Select("flag_aprobado='S'")
                 Dim proveedor As Integer
                 ' proveedor has no initializer, so it keeps its value between iterations. A new
@@ -501,15 +504,20 @@ Public Class Tran_Proforma_Concurso
                     BEOC.Importe_Total = Importe_Total + Impuesto1
                     BEOC.Detalles = coll
                     Dim Ok As Integer = Compra_Orden_BL.Nuevo(BEOC, Nothing, Nothing)
-                    ' A zero result shows no message, and the loop goes on to the next supplier.
-                    If Not Ok = 0 Then AlertControl1.Show(Me, "Éxito", "Se creo la O/C para el proveedor " & Persona.Persona, "", My.Resources.accept)
+                    ' A zero result shows an error message, and the loop goes on to the next supplier.
+                    If Not Ok = 0 Then
+                        AlertControl1.Show(Me, "Éxito", "Se creo la O/C para el proveedor " & Persona.Persona, "", My.Resources.accept)
+                    Else
+                        hayError = True
+                        AlertControl1.Show(Me, "Error", "No se creo la O/C para el proveedor " & Persona.Persona, "", My.Resources.problema)
+                    End If
 
                 End If
 
             Next
-            ' Reached after all suppliers are processed. An exception skips it and leaves the form
-            ' open.
-            Me.Close()
+            ' Reached after all suppliers are processed. An exception or a failed order leaves the
+            ' form open.
+            If Not hayError Then Me.Close()
 
 
         Catch ex As Exception
@@ -539,7 +547,7 @@ Public Class Tran_Proforma_Concurso
                         f("precio_x") = f("precio_x") * txtTipoCambio.EditValue
                     End If
                 Case "02"
-                    If f("codigo_moneda") <> cbMoneda.EditValue Then
+                    If IIf(IsDBNull(f("codigo_moneda")), "01", f("codigo_moneda")) <> cbMoneda.EditValue Then
                         f("precio_x") = f("precio_x") / txtTipoCambio.EditValue
                     End If
             End Select
@@ -575,9 +583,9 @@ Public Class Tran_Proforma_Concurso
 
 
         data = Rpt_Logistica_BL.cuadroComparativo()
-        ' TB becomes a separate sorted copy, and the grid stays bound to the table it had before.
-        TB = tb_view.ToTable
-        For Each f As DataRow In TB.Rows
+        ' The report reads a separate sorted copy, and TB stays bound to the grid.
+        Dim TB_Rep As DataTable = tb_view.ToTable
+        For Each f As DataRow In TB_Rep.Rows
             total_importe = 0
             totalfila = data.Tables(0).NewRow
 
