@@ -137,7 +137,7 @@ Partial Public Class Tran_Proforma_Edit
                 TB_Comparativos = Compra_Proforma_BL.listaComparativos(_Id_Registro)
 
                 Dim Rows() As DataRow
-                Rows = TB_Prov.Select("fecha_envio_proforma NOT IS NULL OR fecha_recepcion_proforma NOT IS NULL")
+                Rows = TB_Prov.Select("fecha_envio_proforma IS NOT NULL OR fecha_recepcion_proforma IS NOT NULL")
 
                 If BE.Codigo_Estado = "05" Or BE.Codigo_Estado = "10" Or Rows.Length > 0 Then
                 End If
