@@ -28,7 +28,7 @@ Partial Public Class Tran_Proforma_Edit
                                 ' An item is added only while the request is not fully covered.
                                 ' For example, 10 requested with 4 quoted and 6 attended gives 10
                                 ' = 4 + 6, so the item is skipped.
-                                If _row("cantidad_solicitada") <> _row("cantidad_proforma") + _row("cantidad_atendida") Then
+                                If _row("cantidad_solicitada") > _row("cantidad_proforma") + _row("cantidad_atendida") Then
                                     Dim row As DataRow = TB.NewRow
                                     row("codigo_producto") = _row("codigo_producto")
                                     row("producto") = _row("producto")
