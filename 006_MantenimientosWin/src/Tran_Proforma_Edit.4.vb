@@ -106,11 +106,12 @@ Partial Public Class Tran_Proforma_Edit
                 Dim obs As String = ""
 
                 Dim rpt As New RptProforma
-                Dim repx As String = My.Computer.FileSystem.GetTempFileName() & "_repx"
+                Dim repx As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_repx"
                 ' The layout is stored as text in the template row and has to be on disk for
-                ' LoadLayout. Each call leaves a new temp file.
+                ' LoadLayout. The temp file is removed once the layout is loaded.
                 IO.File.WriteAllText(repx, TBPlantillas.Rows(0).Item("archivo"))
                 rpt.LoadLayout(repx)
+                IO.File.Delete(repx)
                 rp.Tables(0).AcceptChanges()
 
                 rpt.SqlConnection1.ConnectionString = General.Conexion()
@@ -132,7 +133,7 @@ Partial Public Class Tran_Proforma_Edit
                     ' The supplier name is part of the file name, so two suppliers with the same
                     ' trimmed name write to the same PDF. Proforma 7 for supplier "X " gives
                     ' "SOLICITUD DE PROFORMA 0007-X.pdf" in the temp folder.
-                    Dim fileAttachments As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\SOLICITUD DE PROFORMA " & Format(BE.Numero_Proforma, "0000") & "-" & RTrim(fila_prov("persona")) & ".pdf"
+                    Dim fileAttachments As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\SOLICITUD DE PROFORMA " & Format(BE.Numero_Proforma, "0000") & "-" & String.Join("_", RTrim(fila_prov("persona")).Split(IO.Path.GetInvalidFileNameChars())) & ".pdf"
                     Dim correo_contacto As String = ""
                     DT_Contactos = Persona_BL.Listar_Todos_Contactos(fila_prov("idpersona"), "", "S")
                     If Not IsNothing(DT_Contactos) Then
@@ -144,9 +145,10 @@ Partial Public Class Tran_Proforma_Edit
                     End If
 
                     Dim rpt As New RptProforma
-                    Dim repx As String = My.Computer.FileSystem.GetTempFileName() & "_repx"
+                    Dim repx As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_repx"
                     IO.File.WriteAllText(repx, TBPlantillas.Rows(0).Item("archivo"))
                     rpt.LoadLayout(repx)
+                    IO.File.Delete(repx)
                     rp.Tables(0).AcceptChanges()
 
                     rpt.SqlConnection1.ConnectionString = General.Conexion()
@@ -330,6 +332,7 @@ Partial Public Class Tran_Proforma_Edit
         ElseIf Me.XtraTabControl1.SelectedTabPage Is XtraTabPage3 Then
             Me.btnVerCuadro.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
 
+            Me.btnImprimir.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             Me.btnExportar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             Me.btnEliminar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             Me.btnRecepcionar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
@@ -368,7 +371,7 @@ Partial Public Class Tran_Proforma_Edit
             TB_Prov = Compra_Proforma_BL.Listar_Todos_Proveedores(_Id_Registro)
             gcProveedores.DataSource = TB_Prov
         Catch ex As Exception
-
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 #End Region
