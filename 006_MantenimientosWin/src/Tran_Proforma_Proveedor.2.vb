@@ -135,7 +135,7 @@ Partial Public Class Tran_Proforma_Proveedor
     Sub Exportar()
         ' The suffix gives the file an .xls extension, so Process.Start opens it with the program
         ' associated with that type.
-        Dim excelFile As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Proforma_Proveedor.xls"
+        Dim excelFile As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.Guid.NewGuid().ToString() + "_Proforma_Proveedor.xls")
         gvDetalle.ExportToXls(excelFile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(excelFile)
@@ -170,12 +170,8 @@ Partial Public Class Tran_Proforma_Proveedor
                 cbFormaPago.ItemIndex = 0
                 cbMoneda.EditValue = "01"
 
-                If BEProv.Fecha_Envio_Proforma = CDate("#12:00:00 AM#") Then
-                    deFechaEnvio.EditValue = Nothing
-                Else
-                    deFechaEnvio.EditValue = BEProv.Fecha_Envio_Proforma
-                End If
-                chIncluyeIGV.EditValue = BEProv.Flag_Precios_Con_Impuestos
+                deFechaEnvio.EditValue = Nothing
+                chIncluyeIGV.EditValue = chIncluyeIGV.Properties.ValueUnchecked
             Else
                 If BEProv.Fecha_Recepcion_Proforma = CDate("#12:00:00 AM#") Then
                     deFechaRecepcion.EditValue = Now
@@ -417,7 +413,7 @@ Partial Public Class Tran_Proforma_Proveedor
                 Exit Sub
             End If
 
-            Dim mensaje As New Mensaje_Confirmacion
+            Using mensaje As New Mensaje_Confirmacion
             mensaje.Titulo = "Proforma-Proveedor"
             mensaje.Mensaje = "¿Desea Grabar la Proforma-Proveedor?"
             mensaje.ShowDialog()
@@ -439,6 +435,7 @@ Partial Public Class Tran_Proforma_Proveedor
                     End If
                 End If
             End If
+            End Using
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
@@ -447,10 +444,11 @@ Partial Public Class Tran_Proforma_Proveedor
 
     Sub Tasa_IGV(ByVal Anio As Integer, ByVal Mes As Integer)
         Try
-            ' If the lookup fails, IGV keeps its previous value, which starts at 0, so taxes
-            ' compute as zero.
+            ' If the lookup fails, IGV keeps its previous value, which starts at 0, so saving is
+            ' disabled.
             IGV = Parametro_BL.Obtener_Variable(Anio, Mes, "tasa_igv")
         Catch ex As Exception
+            btnGrabar.Enabled = False
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
