@@ -501,7 +501,7 @@ Partial Class Tran_Provision_Compra_Distribucion
         Me.colSucursal.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.Left
         Me.colSucursal.Name = "colSucursal"
         Me.colSucursal.OptionsColumn.AllowEdit = False
-        Me.colSucursal.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "idsucursal", "Total de registros: {0: #,#0}")})
+        Me.colSucursal.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "idsucursal", "Total de registros: {0: #,#0}")})
         Me.colSucursal.Visible = True
         Me.colSucursal.VisibleIndex = 1
         Me.colSucursal.Width = 115
