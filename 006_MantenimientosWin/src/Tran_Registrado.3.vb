@@ -103,6 +103,7 @@ Partial Public Class Tran_Registrado
                 Dim frm As New Ver_Auditoria
                 frm.Id_Registro = BandedGridView1.GetFocusedRowCellValue("idauditoria")
                 frm.ShowDialog()
+                frm.Dispose()
                 ' Reloads the data after the audit dialog closes.
                 Me.Actualizar()
             Else
@@ -114,6 +115,7 @@ Partial Public Class Tran_Registrado
                 Dim frm As New Ver_Auditoria
                 frm.Id_Registro = BandedGridView2.GetFocusedRowCellValue("idauditoria")
                 frm.ShowDialog()
+                frm.Dispose()
                 Me.Actualizar()
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
