@@ -141,16 +141,16 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit
             If Flag_Recepcion = True Then
                 btnGrabar.Visibility = BarItemVisibility.Never
                 ' IIf returns Object, so 0 converts to BarItemVisibility.Always.
-                btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Requerimientos, eTipoAcceso.Imprimir) = True, 0, BarItemVisibility.Never)
-                btnImprimir.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Requerimientos, eTipoAcceso.Exportar) = True, 0, BarItemVisibility.Never)
+                btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Requerimientos, eTipoAcceso.Exportar) = True, 0, BarItemVisibility.Never)
+                btnImprimir.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Requerimientos, eTipoAcceso.Imprimir) = True, 0, BarItemVisibility.Never)
             Else
                 If _Id_Registro = 0 Then
                     btnGrabar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Requerimientos_Edicion, eTipoAcceso.Insertar) = True, 0, BarItemVisibility.Never)
                 Else
                     btnGrabar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Requerimientos_Edicion, eTipoAcceso.Modificar) = True, 0, BarItemVisibility.Never)
                 End If
-                btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Requerimientos_Edicion, eTipoAcceso.Imprimir) = True, 0, BarItemVisibility.Never)
-                btnImprimir.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Requerimientos_Edicion, eTipoAcceso.Exportar) = True, 0, BarItemVisibility.Never)
+                btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Requerimientos_Edicion, eTipoAcceso.Exportar) = True, 0, BarItemVisibility.Never)
+                btnImprimir.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Requerimientos_Edicion, eTipoAcceso.Imprimir) = True, 0, BarItemVisibility.Never)
             End If
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
