@@ -444,7 +444,7 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit
                     ROW("cantidad") = Fila("cantidad")
 
                     ' Quotes are doubled for the filter syntax, e.g. A'1 becomes partida='A''1'.
-                    Dim Filas() As DataRow = TB_Partida.Select("partida='" & Trim(Fila("partida")).Replace("'", "''") & "'")
+                    Dim Filas() As DataRow = TB_Partida.Select("partida='" & Trim(Fila("partida").ToString()).Replace("'", "''") & "'")
 
                     ' Only the first matching partida supplies the name. With no match,
                     ' partida_nombre stays unset.
@@ -464,19 +464,20 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit
                 Dim TB_Plantilla As DataTable = New DataTable, archivo_repx As String
 
                 ' LoadLayout reads from a path, so the stored layout text is written to a
-                ' temporary file first.
-                archivo_repx = My.Computer.FileSystem.GetTempFileName & "_repx"
+                ' temporary file first, named at random in the temp folder.
+                archivo_repx = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & "_repx"
 
                 ' The first row of the returned template list is the layout used.
                 TB_Plantilla = Plantilla_BL.Lista_CB(5013, "S")
                 ' Without a template the preview is not opened.
-                If IsNothing(TB_Plantilla) Or TB_Plantilla.Rows.Count = 0 Then
+                If IsNothing(TB_Plantilla) OrElse TB_Plantilla.Rows.Count = 0 Then
                     AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
                     Exit Sub
                 End If
 
                 File.WriteAllText(archivo_repx, TB_Plantilla.Rows(0).Item("archivo"))
                 Rpt.LoadLayout(archivo_repx)
+                File.Delete(archivo_repx)
 
                 ' The report gets the application connection as well as the in-memory data set
                 ' built above.

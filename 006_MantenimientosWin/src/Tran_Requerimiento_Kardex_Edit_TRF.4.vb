@@ -136,7 +136,7 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit_TRF
                     TBR.Item("cantidad") = row.Item("cantidad")
 
                     Dim FilasOri() As DataRow
-                    FilasOri = TB_Partida.Select("partida='" & Trim(row.Item("partida")) & "'")
+                    FilasOri = TB_Partida.Select("partida='" & Trim(row.Item("partida").ToString()) & "'")
 
                     ' Only the first matching partida is used. With no match, partida_nombre stays
                     ' unset for that row.
