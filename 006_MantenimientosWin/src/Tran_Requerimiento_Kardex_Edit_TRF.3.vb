@@ -164,11 +164,11 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit_TRF
                     If _Id_Registro = 0 Then
                         BE.Codigo_Estado = "25" ' estado aprobado
                         BE.Flag_Aprobado = "S" '' aprobado = si
-                        Me.Text = Me.Text & " - Aprobado"
                         ' Nuevo returns the new id, and anything not above zero is treated as a
                         ' failed insert.
                         Dim Numero As Integer = Requerimiento_Kardex_BL.Nuevo(BE, True)
                         If Numero > 0 Then
+                            Me.Text = Me.Text & " - Aprobado"
                             AlertControl1.Show(Me, "Nuevo Registro", "Se grabo el Requerimiento", "Ok", My.Resources.ok)
                             ' The new id is stored before Inicio, so a later Grabar takes the
                             ' update branch instead of inserting again.
