@@ -157,8 +157,8 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit_TRF
                 Dim oRpt As New Reportes.Win.Rpt_Requerimiento_Kardex
                 Dim tbPlantilla As New DataTable
                 ' The stored template text is written to a temporary file so LoadLayout can read
-                ' it from disk.
-                Dim path As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+                ' it from disk, named at random in the temp folder.
+                Dim path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_repx"
                 tbPlantilla = Plantilla_BL.Lista_CB(5013, "S")
                 ' Printing needs at least one template row for 5013 with "S". Only the first row's
                 ' archivo is used.
@@ -166,8 +166,12 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit_TRF
                     AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
                     Return
                 Else
-                    System.IO.File.WriteAllText(path, tbPlantilla.Rows(0).Item("archivo"))
-                    oRpt.LoadLayout(path)
+                    Try
+                        System.IO.File.WriteAllText(path, tbPlantilla.Rows(0).Item("archivo"))
+                        oRpt.LoadLayout(path)
+                    Finally
+                        System.IO.File.Delete(path)
+                    End Try
                     ' Points the layout's own SQL connection at the application connection before
                     ' the preview is shown.
                     oRpt.SqlConnection1.ConnectionString = General.Conexion
