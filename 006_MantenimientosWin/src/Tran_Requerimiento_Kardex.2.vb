@@ -81,6 +81,7 @@ Partial Public Class Tran_Requerimiento_Kardex
     ''' here.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed Then Return
         Actualizar_Fin()
     End Sub
 

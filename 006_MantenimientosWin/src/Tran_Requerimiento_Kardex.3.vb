@@ -253,6 +253,7 @@ Partial Public Class Tran_Requerimiento_Kardex
             ' The pending list ignores the date range and always loads every open request. Only
             ' the historic list is limited by fechaIni and fechaFin.
             TB_Pendiente = Requerimiento_Kardex_BL.Listar_Todos_Cabecera(Nothing, Nothing, Filtro_Pendiente)
+            If BackgroundWorker1.CancellationPending Then Return
             TB_Historico = Requerimiento_Kardex_BL.Listar_Todos_Cabecera(fechaIni, fechaFin, Filtro_Historico)
 
         Catch ex As Exception

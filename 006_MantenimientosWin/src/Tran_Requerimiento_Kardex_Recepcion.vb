@@ -22,6 +22,7 @@ Public Class Tran_Requerimiento_Kardex_Recepcion
         ' Yes asks the worker to cancel and lets the form close. No or Cancel keep the form open.
         If BackgroundWorker1.IsBusy Then
             If MessageBox.Show("¿Desea Cancelar la Consulta?", "Salir", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning) = DialogResult.Yes Then
+                BackgroundWorker1.WorkerSupportsCancellation = True
                 BackgroundWorker1.CancelAsync()
             Else
                 e.Cancel = True
@@ -75,9 +76,11 @@ Public Class Tran_Requerimiento_Kardex_Recepcion
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
+        If BackgroundWorker1.CancellationPending Then e.Cancel = True
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed Then Return
         Actualizar_Fin()
     End Sub
 
@@ -278,6 +281,7 @@ Public Class Tran_Requerimiento_Kardex_Recepcion
         Msje_Error = ""
         Try
             TB_Pendiente = Requerimiento_Kardex_BL.Listar_Todos_Cabecera(Nothing, Nothing, Filtro_Pendiente)
+            If BackgroundWorker1.CancellationPending Then Return
             TB_Historico = Requerimiento_Kardex_BL.Listar_Todos_Cabecera(fechaIni, fechaFin, Filtro_Historico)
         Catch ex As Exception
             Msje_Error = ex.Message

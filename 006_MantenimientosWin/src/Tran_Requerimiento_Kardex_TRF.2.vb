@@ -85,6 +85,7 @@ Partial Public Class Tran_Requerimiento_Kardex_TRF
         Actualizar_Inicio()
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed Then Return
         Actualizar_Fin()
     End Sub
 

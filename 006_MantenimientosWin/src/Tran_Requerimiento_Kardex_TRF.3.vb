@@ -221,6 +221,7 @@ Partial Public Class Tran_Requerimiento_Kardex_TRF
             ' The pending list ignores the date range and always loads every open requirement.
             ' Only the historical list is limited by the dates.
             TB_Pendiente = Requerimiento_Kardex_BL.Listar_Todos_Cabecera(Nothing, Nothing, Filtro_Pendiente)
+            If BackgroundWorker1.CancellationPending Then Return
             TB_Historico = Requerimiento_Kardex_BL.Listar_Todos_Cabecera(fechaIni, fechaFin, Filtro_Historico)
         Catch ex As Exception
             ' The exception is kept as text, not rethrown, so Actualizar_Fin can report it.
