@@ -115,7 +115,7 @@ Partial Public Class Tran_Solicitud_Registrado
     Private Sub ch_DoubleClick(sender As Object, e As EventArgs) Handles ch.DoubleClick
         Dim _Fila As DataRow
         For Each _Fila In TB.Rows
-            If _Fila("documento") = GridView1.GetFocusedRowCellValue("idsolicitud") Then
+            If _Fila("idsolicitud") = GridView1.GetFocusedRowCellValue("idsolicitud") Then
                 If _Fila("ok") = True Then
                     _Fila("ok") = False
                 Else
