@@ -83,10 +83,17 @@ Partial Public Class Tran_Transferencia_Banco
         If btnEditar.Visibility = 0 Then
             ' A key value that is not greater than zero counts as no selection.
             If GridView1.GetFocusedRowCellValue("codigo_transferencia") > 0 Then
-                Dim FrmTrans As New Tran_Transferencia_Banco_Edit
-                FrmTrans.Id_Registro = GridView1.GetFocusedRowCellValue("codigo_transferencia")
-                FrmTrans.Padre = Me
-                FrmTrans.ShowDialog()
+                If Transferencia_cheques = True Then
+                    Dim FrmCheq As New TransferenciaChequesEdit
+                    FrmCheq.Id_Registro = GridView1.GetFocusedRowCellValue("codigo_transferencia")
+                    FrmCheq.Padre = Me
+                    FrmCheq.ShowDialog()
+                Else
+                    Dim FrmTrans As New Tran_Transferencia_Banco_Edit
+                    FrmTrans.Id_Registro = GridView1.GetFocusedRowCellValue("codigo_transferencia")
+                    FrmTrans.Padre = Me
+                    FrmTrans.ShowDialog()
+                End If
             Else
                 AlertControl1.Show(Me, "Error", "No ha seleccionado ningun registro", "error", My.Resources.problema)
             End If
