@@ -117,10 +117,10 @@ Partial Public Class Tran_Transferencia_Banco_Edit
     Sub Tipo_Cambio(Codigo_Moneda As String, Fecha As Date)
         Try
             ' This takes the selling rate for the chosen date. If the lookup throws, the field
-            ' keeps its previous value and an alert is shown, so Validar can still see an old
-            ' rate.
+            ' is cleared and an alert is shown, so Validar asks for a rate before saving.
             Me.txtTipoCambio.EditValue = BusinessLogic.Tipo_Cambio_BL.Obtener_TC_Venta(Codigo_Moneda, Fecha)
         Catch ex As Exception
+            Me.txtTipoCambio.EditValue = Nothing
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub

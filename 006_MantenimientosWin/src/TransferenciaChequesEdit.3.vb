@@ -119,10 +119,11 @@ Partial Public Class TransferenciaChequesEdit
 
     Sub Tipo_Cambio(ByVal Codigo_Moneda As String, ByVal Fecha As Date)
         Try
-            ' If the lookup throws, the previous rate stays in the box and only the alert is
-            ' shown.
+            ' If the lookup throws, the box is cleared and the alert is shown, so Validar asks
+            ' for a rate before saving.
             txtTipoCambio.EditValue = (Tipo_Cambio_BL.Obtener_TC_Venta(Codigo_Moneda, Fecha))
         Catch ex As Exception
+            txtTipoCambio.EditValue = Nothing
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
