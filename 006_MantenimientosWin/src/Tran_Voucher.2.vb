@@ -132,6 +132,7 @@ Partial Public Class Tran_Voucher
     ''' handler runs back on the UI thread, so updating controls is allowed here.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         Actualizar_Fin()
     End Sub
 
