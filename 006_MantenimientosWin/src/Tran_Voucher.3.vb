@@ -139,9 +139,9 @@ Partial Public Class Tran_Voucher
 
         Dim Archivo As String
 
-        ' The suffix is appended to the whole temp file name, so the exported file is a different
-        ' file from the one GetTempFileName creates.
-        Archivo = My.Computer.FileSystem.GetTempFileName.ToString + "_Asientos.xls"
+        ' A random name in the temp folder, no file created before the export. The suffix ends
+        ' the name in .xls, so the file opens by its extension.
+        Archivo = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "_Asientos.xls"
         BandedGridView1.ExportToXls(Archivo)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
