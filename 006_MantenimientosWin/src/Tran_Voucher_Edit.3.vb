@@ -86,6 +86,7 @@ Partial Public Class Tran_Voucher_Edit
             ' is balanced.
             If txtSaldoSoles.EditValue <> 0.0 Or txtSaldoDolares.EditValue <> 0.0 Then
                 AlertControl1.Show(Me, "Error", "El Asiento esta descuadrado", "error", My.Resources.problema)
+                Exit Sub
             End If
             Dim Mensaje As New Mensaje_Confirmacion
             Mensaje.Titulo = "Asiento" : Mensaje.Mensaje = "¿Desea Grabar el Asiento?"
