@@ -36,6 +36,7 @@ Partial Public Class Tran_Voucher_Edit
 
                 If txtSaldoSoles.EditValue <> 0.0 Or txtSaldoDolares.EditValue <> 0.0 Then
                     AlertControl1.Show(Me, "Error", "El Asiento esta descuadrado", "error", My.Resources.problema)
+                    Exit Sub
                 End If
 
                 Dim f As New Tran_Periodo
