@@ -13,6 +13,7 @@ Public Class TransferenciaCD
     Private fechaIni As Date
     Private fechaFin As Date
     Private Msje_Error As String
+    Private almacenesSel As String
     Private IdAlmacen As Integer
     Private BESucursal As Sucursal_BE = New Sucursal_BE
     Private _guiaIngreso As Boolean
@@ -228,6 +229,7 @@ Public Class TransferenciaCD
         ' fechaFin, not the editors.
         fechaIni = deFechaInicio.EditValue
         fechaFin = deFechaFin.EditValue
+        almacenesSel = CStr(cboAlmacenes.EditValue)
 
         ' Actualizar_Fin re-enables exactly this set of buttons, so keep the two lists in step.
         BarEditItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -261,7 +263,7 @@ Public Class TransferenciaCD
             ' Tokens that do not parse as integers are dropped. The ids written into the filter
             ' are re-rendered from the parsed values, so only digits reach the SQL text. For
             ' example, "3, 7,x" gives "3,7".
-            For Each parte As String In CStr(cboAlmacenes.EditValue).Split(","c)
+            For Each parte As String In almacenesSel.Split(","c)
                 Dim idAlm As Integer
                 If Integer.TryParse(parte.Trim(), idAlm) Then idsAlmacen.Add(idAlm.ToString())
             Next
@@ -604,7 +606,7 @@ Public Class TransferenciaCD
                 E_D = New ReposicionesDetalle_BE
                 contador += 1
                 E_D.IdReposicion = 0
-                E_D.IdItem = 1
+                E_D.IdItem = contador
                 E_D.Codigo_Producto = Row("codigo_producto")
                 ' The requested and served quantities both start at the kardex quantity; the
                 ' assigned, delivered and dispatched quantities start at zero.
