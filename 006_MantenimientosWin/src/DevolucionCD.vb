@@ -465,6 +465,10 @@ Public Class DevolucionCD
         detalle()
     End Sub
 
+    Private Sub gvPrincipal_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles gvPrincipal.FocusedRowChanged
+        TBDet.Clear()
+    End Sub
+
     ''' <summary>
     ''' Clicks that arrive while a load is running are ignored. The grid stays disabled so the
     ''' focused row cannot change before detalle_inicio reads it.

@@ -110,13 +110,13 @@ Public Class TransferenciasConsignacion
     End Sub
 
     Public Sub eliminar()
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("idpedido") <> Nothing Then
             Dim frm As New Mensaje_Confirmacion
             frm.Titulo = "Pregunta"
             frm.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
             frm.ShowDialog()
             If frm.Respuesta = True Then
-                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idpartida")) Then
+                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idpedido")) Then
                     AlertControl1.Show(Me, "Éxito", "Se elimino el registro.", "", My.Resources.accept)
                     actualizar()
                 Else
@@ -258,6 +258,10 @@ Public Class TransferenciasConsignacion
         detalle()
     End Sub
 
+    Private Sub gvPrincipal_FocusedRowChanged(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles gvPrincipal.FocusedRowChanged
+        TBDet.Clear()
+    End Sub
+
     ''////////Actualizar DETALLE////////////
     Public Sub detalle()
         ' Only one detail load runs at a time, and clicks while it is busy are ignored.
@@ -276,8 +280,10 @@ Public Class TransferenciasConsignacion
     End Sub
 
     Public Sub detalle_fin()
-        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.OnlyInCustomizing
-        bloqueaBotones(True)
+        If Not hiloDatos.IsBusy Then
+            beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.OnlyInCustomizing
+            bloqueaBotones(True)
+        End If
         gcPrincipal.Enabled = True
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)

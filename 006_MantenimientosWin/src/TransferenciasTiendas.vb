@@ -421,6 +421,10 @@ Public Class TransferenciasTiendas
         detalle()
     End Sub
 
+    Private Sub gvPrincipal_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles gvPrincipal.FocusedRowChanged
+        TBDet.Clear()
+    End Sub
+
     ''' <summary>
     ''' A click while a detail load is still running is ignored. The main grid stays disabled until
     ''' detalle_fin re-enables it.
