@@ -31,6 +31,7 @@ Public Class DevolucionCD
     ''' </summary>
     Dim TBTemp As New DataTable
     Dim msg_error As String
+    Dim msg_error_det As String
     Dim BE As New Kardex_BE
     Dim BEMovimiento As New Almacen_Movimiento_BE
     Dim BL As New TelviZo.BusinessLogic.Reposiciones_BL
@@ -401,8 +402,7 @@ Public Class DevolucionCD
         beProgreso.Visibility = Windows.Forms.FormWindowState.Minimized
         bloqueaBotones(True)
 
-        ' msg_error is shared by both workers, so a failure from either load is reported by
-        ' whichever completion handler runs first.
+        ' msg_error is the list load's own; the detail load reports its failure in msg_error_det.
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
             msg_error = ""
@@ -485,7 +485,7 @@ Public Class DevolucionCD
         Try
             TBDet = Reposiciones_BL.Listar_Todos_Detalle(gvPrincipal.GetFocusedRowCellValue("idreposicion"))
         Catch ex As Exception
-            msg_error = ex.Message
+            msg_error_det = ex.Message
         End Try
     End Sub
     ''' <summary>
@@ -496,9 +496,9 @@ Public Class DevolucionCD
         beProgreso.Visibility = Windows.Forms.FormWindowState.Minimized
         bloqueaBotones(True)
         gcPrincipal.Enabled = True
-        If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
-            msg_error = ""
+        If msg_error_det <> "" Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error_det, My.Resources.problema)
+            msg_error_det = ""
         Else
             gcDetalle.DataSource = TBDet
             gvDetalle.BestFitColumns()

@@ -8,6 +8,7 @@ Public Class TransferenciasConsignacion
     Dim TBDet As New DataTable
     Dim TBTemp As New DataTable
     Dim msg_error As String
+    Dim msg_error_det As String
     Dim BE As New Kardex_BE
     Dim BEMovimiento As New Almacen_Movimiento_BE
     Dim BLPedidos As New Pedidos_BL
@@ -275,7 +276,7 @@ Public Class TransferenciasConsignacion
         Try
             TBDet = BLPedidos.tranferenciaPedidosId(gvPrincipal.GetFocusedRowCellValue("idpedido"))
         Catch ex As Exception
-            msg_error = ex.Message
+            msg_error_det = ex.Message
         End Try
     End Sub
 
@@ -285,9 +286,9 @@ Public Class TransferenciasConsignacion
             bloqueaBotones(True)
         End If
         gcPrincipal.Enabled = True
-        If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
-            msg_error = ""
+        If msg_error_det <> "" Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error_det, My.Resources.problema)
+            msg_error_det = ""
             Exit Sub
         End If
         ' TBDet now holds the new table, which nuevo checks and copies.

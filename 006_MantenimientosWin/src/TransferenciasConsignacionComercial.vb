@@ -11,6 +11,7 @@ Public Class TransferenciasConsignacionComercial
     Dim BLPedido As New Pedidos_BL
 
     Private msg_error As String
+    Private msg_error_det As String
 
     Dim BE As New Kardex_BE
     Dim BEMovimiento As New Almacen_Movimiento_BE
@@ -121,7 +122,7 @@ Public Class TransferenciasConsignacionComercial
     End Sub
 
     Public Sub eliminar()
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("idpedido") <> Nothing Then
             Dim mensaje As New Mensaje_Confirmacion
             mensaje.Titulo = "Pregunta"
             mensaje.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
@@ -129,7 +130,7 @@ Public Class TransferenciasConsignacionComercial
 
 
             If mensaje.Respuesta Then
-                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idpartida")) Then
+                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idpedido")) Then
                     AlertControl1.Show(Me, "Éxito", "Se elimino el registro.", "", My.Resources.accept)
                     actualizar()
                 Else
@@ -310,26 +311,28 @@ Public Class TransferenciasConsignacionComercial
     End Sub
 
     ''' <summary>
-    ''' Runs on the BackgroundWorker1 thread. It shares msg_error with the list load.
+    ''' Runs on the BackgroundWorker1 thread. Errors go into msg_error_det, apart from the list load.
     ''' </summary>
     Public Sub detalle_inicio()
 
         Try
             TBDet = BLPedidos.tranferenciaPedidosIdComercial(gvPrincipal.GetFocusedRowCellValue("idpedido"))
         Catch ex As Exception
-            msg_error = ex.Message
+            msg_error_det = ex.Message
             Exit Sub
         End Try
     End Sub
 
     Public Sub detalle_fin()
-        beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-        bloqueaBotones(True)
+        If Not hiloDatos.IsBusy Then
+            beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            bloqueaBotones(True)
+        End If
         gcPrincipal.Enabled = True
 
-        If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
-            msg_error = ""
+        If msg_error_det <> "" Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error_det, My.Resources.problema)
+            msg_error_det = ""
         Else
             gcDetalle.DataSource = TBDet
             gvDetalle.BestFitColumns()

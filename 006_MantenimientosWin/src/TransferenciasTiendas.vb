@@ -16,6 +16,7 @@ Public Class TransferenciasTiendas
     Private TBTemp As New DataTable
 
     Private msg_error As String
+    Private msg_error_det As String
 
     Dim BE As New Kardex_BE
     Dim BEMovimiento As New Almacen_Movimiento_BE
@@ -356,7 +357,7 @@ Public Class TransferenciasTiendas
         beProgreso.Visibility = BarItemVisibility.Never
         bloqueaBotones(True)
 
-        ' msg_error is shared by both workers and is cleared once it has been shown.
+        ' msg_error is the list load's own (the detail load has msg_error_det) and is cleared once it has been shown.
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
             msg_error = ""
@@ -442,7 +443,7 @@ Public Class TransferenciasTiendas
         Try
             TBDet = Reposiciones_BL.Listar_Todos_Detalle(gvPrincipal.GetFocusedRowCellValue("idreposicion"))
         Catch ex As Exception
-            msg_error = ex.Message
+            msg_error_det = ex.Message
         End Try
     End Sub
 
@@ -451,9 +452,9 @@ Public Class TransferenciasTiendas
         bloqueaBotones(True)
         gcPrincipal.Enabled = True
 
-        If msg_error <> "" Then
-            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)
-            msg_error = ""
+        If msg_error_det <> "" Then
+            AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error_det, My.Resources.problema)
+            msg_error_det = ""
         Else
             gcDetalle.DataSource = TBDet
             gvDetalle.BestFitColumns()
