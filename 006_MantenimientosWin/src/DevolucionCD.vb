@@ -139,12 +139,12 @@ Public Class DevolucionCD
 
                     ' The list is queried again for state '09' and the branch in the idsucursal
                     ' app setting. A missing or non-numeric setting makes CInt throw, which lands
-                    ' in the Catch below. Assigning TB does not rebind the grid, which keeps
-                    ' showing the earlier table.
-                    TB = Reposiciones_BL.transferenciaPorTienda(deFechaInicio.EditValue, deFechaFin.EditValue, CInt(System.Configuration.ConfigurationManager.AppSettings("idsucursal")), "a.codigo_estado='09'")
+                    ' in the Catch below. The result is kept apart from TB, which still holds the
+                    ' listed transfers.
+                    Dim TBRecepcion As DataTable = Reposiciones_BL.transferenciaPorTienda(deFechaInicio.EditValue, deFechaFin.EditValue, CInt(System.Configuration.ConfigurationManager.AppSettings("idsucursal")), "a.codigo_estado='09'")
 
 
-                    For Each dr As DataRow In TB.Rows
+                    For Each dr As DataRow In TBRecepcion.Rows
                         If dr("idreposicion") = idkardex Then
                             encontrado = True
                             Exit For
@@ -303,14 +303,14 @@ Public Class DevolucionCD
         End If
     End Sub
     Public Sub eliminar()
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("idreposicion") <> Nothing Then
             Dim objFrmMensaje As New Mantenimientos.Win.Mensaje_Confirmacion
             objFrmMensaje.Titulo = "Pregunta"
             objFrmMensaje.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
 
             objFrmMensaje.ShowDialog()
             If objFrmMensaje.Respuesta Then
-                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idpartida")) Then
+                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idreposicion")) Then
                     AlertControl1.Show(Me, "Éxito", "Se elimino el registro.", "", My.Resources.accept)
                     actualizar()
                 Else
@@ -489,12 +489,13 @@ Public Class DevolucionCD
         End Try
     End Sub
     ''' <summary>
-    ''' Re-enables the grid and the buttons. The buttons are unlocked even though detalle never
-    ''' locked them.
+    ''' Re-enables the grid, and the buttons unless the list load (hiloDatos) is still running.
     ''' </summary>
     Public Sub detalle_fin()
-        beProgreso.Visibility = Windows.Forms.FormWindowState.Minimized
-        bloqueaBotones(True)
+        If Not hiloDatos.IsBusy Then
+            beProgreso.Visibility = Windows.Forms.FormWindowState.Minimized
+            bloqueaBotones(True)
+        End If
         gcPrincipal.Enabled = True
         If msg_error_det <> "" Then
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error_det, My.Resources.problema)

@@ -120,9 +120,9 @@ Public Class TransferenciasTiendas
                     IdMovimiento = gvPrincipal.GetFocusedRowCellValue("idreposicion")
                     ' The transfer is re-read from the current date range, this time filtered to
                     ' state '09'. If it is no longer there, the exit is refused. This query's
-                    ' result replaces TB, but the grid is rebound only when actualizar_fin runs.
-                    TB = Reposiciones_BL.transferenciaPorTienda(CDate(deFechaInicio.EditValue), CDate(deFechaFin.EditValue), System.Configuration.ConfigurationManager.AppSettings("idsucursal"), "a.codigo_estado='09'")
-                    For Each item As DataRow In TB.Rows
+                    ' result is kept apart from TB, which still holds the listed transfers.
+                    Dim TBRecepcion As DataTable = Reposiciones_BL.transferenciaPorTienda(CDate(deFechaInicio.EditValue), CDate(deFechaFin.EditValue), System.Configuration.ConfigurationManager.AppSettings("idsucursal"), "a.codigo_estado='09'")
+                    For Each item As DataRow In TBRecepcion.Rows
                         If item("idreposicion") = IdMovimiento Then
                             EncontroPedido = True
                             Exit For
@@ -271,13 +271,13 @@ Public Class TransferenciasTiendas
     End Sub
 
     Public Sub eliminar()
-        If gvPrincipal.GetFocusedRowCellValue("") <> Nothing Then
+        If gvPrincipal.GetFocusedRowCellValue("idreposicion") <> Nothing Then
             Dim frm As New Mensaje_Confirmacion
             frm.Titulo = "Pregunta"
             frm.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
             frm.ShowDialog()
             If frm.Respuesta = True Then
-                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idpartida")) Then
+                If BL.eliminar(gvPrincipal.GetFocusedRowCellValue("idreposicion")) Then
                     AlertControl1.Show(Me, "Éxito", "Se elimino el registro.", "", My.Resources.accept)
                     actualizar()
                 Else
@@ -448,8 +448,10 @@ Public Class TransferenciasTiendas
     End Sub
 
     Public Sub detalle_fin()
-        beProgreso.Visibility = BarItemVisibility.Never
-        bloqueaBotones(True)
+        If Not hiloDatos.IsBusy Then
+            beProgreso.Visibility = BarItemVisibility.Never
+            bloqueaBotones(True)
+        End If
         gcPrincipal.Enabled = True
 
         If msg_error_det <> "" Then
