@@ -32,11 +32,13 @@ Partial Public Class Transferencias_Parametro
 
 
         If periodo <> "1900" Then
-            ' Loads from the business layer only while the table is missing or empty; once it has
-            ' rows, later periods reuse the same table.
+            ' Loads from the business layer while the table is missing or empty; a period not yet
+            ' in the table is loaded and merged into the same table.
             If TBRolPedido Is Nothing OrElse TBRolPedido.Rows.Count = 0 Then
                 TBRolPedido = ReposicionesParametros_BL.Listar_Parametro_Rol_Pedido("periodo=" + periodo)
                 TBRolPedido.Columns.Add("semana", GetType(String))
+            ElseIf TBRolPedido.Select("periodo='" & periodo & "'").Length = 0 Then
+                TBRolPedido.Merge(ReposicionesParametros_BL.Listar_Parametro_Rol_Pedido("periodo=" + periodo))
             End If
 
             If TBListaBlanca IsNot Nothing AndAlso TBListaBlanca.Rows.Count > 0 Then
@@ -90,16 +92,18 @@ Partial Public Class Transferencias_Parametro
 
                 'LLenar la Semana en numero
             Else
-                ' Renumbers every row in table order as S1, S2, … regardless of its periodo, so
+                ' Renumbers this period's rows in table order as S1, S2, …, so
                 ' row order must match week order.
                 Dim i As Integer = 0
-                For Each xrow As DataRow In TBRolPedido.Rows
+                For Each xrow As DataRow In TBRolPedido.Select("periodo='" & periodo & "'")
 
                     i = i + 1
                     xrow.Item("semana") = "S" + i.ToString()
                 Next
             End If
 
+            ' The table keeps every period loaded (Grabar saves them all); the grid shows this one.
+            Me.gvRolPedido.ActiveFilterString = "[periodo] = " & periodo
             Me.gcRolPedido.DataSource = TBRolPedido
 
         End If
