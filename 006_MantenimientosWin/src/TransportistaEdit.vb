@@ -71,6 +71,7 @@ Public Class TransportistaEdit
 
             End If
         Catch ex As Exception
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
     Public Sub preparar()
@@ -104,7 +105,7 @@ Public Class TransportistaEdit
 
         If cbTipoDoc.EditValue = "" Then
             AlertControl1.Show(Me, "Proceso denegado", "Debe ingresar el tipo de Identidad.", "", My.Resources.problema)
-            txtNroIdentidad.Focus()
+            cbTipoDoc.Focus()
             resultado = True
         End If
 
