@@ -143,7 +143,8 @@ Public Class UC_Buscador_Nuevo
                 End If
             End If
         Catch ex As Exception
-            Exit Sub
+            e.Cancel = True
+            XtraMessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub popTexto_SizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles popTexto.SizeChanged
