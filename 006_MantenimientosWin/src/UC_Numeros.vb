@@ -197,7 +197,7 @@ Public Class UC_Numeros
                 If dec <> "" Then
                     If btnVCant.ToString.Contains(".") Then
                         tmpStr = btnVCant.Substring(btnVCant.LastIndexOf(".") + 1)
-                        If tmpStr.ToString.Contains("0") Or tmpStr = "" Then
+                        If tmpStr = "" Then
                             txt.Text = txt.Text & Valor
                             popTexto.EditValue &= Valor
                         Else
@@ -224,7 +224,7 @@ Public Class UC_Numeros
                     If dec <> "" Then
                         If btnVCant.ToString.Contains(".") Then
                             tmpStr = btnVCant.Substring(btnVCant.LastIndexOf(".") + 1)
-                            If tmpStr.ToString.Contains("0") Or tmpStr = "" Then
+                            If tmpStr = "" Then
                                 txt.Text = txt.Text & Valor
                                 popTexto.EditValue &= Valor
                             Else
