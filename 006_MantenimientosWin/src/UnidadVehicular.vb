@@ -14,6 +14,7 @@ Public Class UnidadVehicular
     Public Sub nuevo()
         Dim form1 As UnidadVehicularEdit = New UnidadVehicularEdit()
         form1.ShowDialog()
+        actualizar()
 
     End Sub
     Public Sub editar()
@@ -43,9 +44,9 @@ Public Class UnidadVehicular
 
     Public Sub exportar()
         Dim destino As String
-        ' GetTempFileName creates a unique empty file. Appending the suffix gives a separate path,
-        ' and the file is opened with whatever program handles .xls.
-        destino = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        ' A random name in the temp folder plus the suffix gives a unique path, and the file is
+        ' opened with whatever program handles .xls.
+        destino = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "_datos.xls"
         Me.gvPrincipal.ExportToXls(destino)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         System.Diagnostics.Process.Start(destino)
