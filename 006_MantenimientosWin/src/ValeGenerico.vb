@@ -121,6 +121,7 @@ Public Class ValeGenerico
     ''' </summary>
     Private Sub txtCodigo_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles txtCodigo.EditValueChanged
         contadorEnter = 0
+        Me.Tag = 2
     End Sub
 
 End Class
