@@ -38,7 +38,7 @@ Public Class ValesConsumo
 
         ' "05" is the unchecked value of the Activo column, so rows already voided are skipped
         ' without any message.
-        If gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
+        If gvPrincipal.GetFocusedRowCellValue("idvale") <> Nothing AndAlso gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
             Dim frm = New Mensaje_Confirmacion
             frm.Titulo = "Pregunta"
             frm.Mensaje = "¿Esta seguro de anular el documento " & gvPrincipal.GetFocusedRowCellValue("numero_vale") & "?"

@@ -1,6 +1,8 @@
 Public Class ValesConsumoAutomaticos
     Private TB As New DataTable
     Private msg_error As String
+    Private fechaInicio As Object
+    Private fechaFin As Object
     Private BL As New TelviZo.BusinessLogic.ValeAutomatico_BL
     Sub inicio()
         ' On the 15th, the range runs from the 1st to the 15th of the current month.
@@ -33,7 +35,7 @@ Public Class ValesConsumoAutomaticos
         End If
     End Sub
     Sub anular()
-        If gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
+        If gvPrincipal.GetFocusedRowCellValue("idvaleauto") <> Nothing AndAlso gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
             Dim msgbox As New Mensaje_Confirmacion
             msgbox.Titulo = "Pregunta"
             msgbox.Mensaje = "¿Esta seguro de anular el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
@@ -90,6 +92,8 @@ Public Class ValesConsumoAutomaticos
         bloqueaBotones(False)
         ' RunWorkerAsync throws if the worker is still busy, so bloqueaBotones(False) disables the
         ' search button and toolbar buttons first to stop a second refresh starting.
+        fechaInicio = deFechaInicio.EditValue
+        fechaFin = deFechaFin.EditValue
         Me.hiloDatos.RunWorkerAsync()
     End Sub
     Sub bloqueaBotones(sw As Boolean)
@@ -121,7 +125,7 @@ Public Class ValesConsumoAutomaticos
         Try
             ' This runs on the worker thread, so it must not touch any control. Errors are kept in
             ' msg_error rather than thrown, and actualizar_fin reads them on the UI thread.
-            TB = BL.traerTodos(Nothing, Nothing)
+            TB = BL.traerTodos(fechaInicio, fechaFin)
         Catch ex As Exception
             msg_error = ex.Message
         End Try

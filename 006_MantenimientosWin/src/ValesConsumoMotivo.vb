@@ -48,7 +48,7 @@ Public Class ValesConsumoMotivo
         Dim msg As Mensaje_Confirmacion
 
         ' Rows whose status is "05" get no confirmation and are not sent to anula.
-        If gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
+        If gvPrincipal.GetFocusedRowCellValue("idmotivo") <> Nothing AndAlso gvPrincipal.GetFocusedRowCellValue("codigo_estado") <> "05" Then
             msg = New Mensaje_Confirmacion
             msg.Titulo = "Pregunta"
             msg.Mensaje = "¿Esta seguro de anular el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"

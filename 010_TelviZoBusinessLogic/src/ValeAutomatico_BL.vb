@@ -53,10 +53,10 @@ Public Class ValeAutomatico_BL
         Return If(Datos.Obtener(Of ValeAutomatico_BE)(Columnas & " WHERE v.idvaleauto = @id", "@id", CInt(Val(If(IdValeAuto, 0)))), New ValeAutomatico_BE)
     End Function
 
-    ''' <summary>All the rules; the arguments (the screen passes Nothing) filter from a start date and by state when set.</summary>
-    Public Function traerTodos(ByVal Desde As Object, ByVal Codigo_Estado As Object) As DataTable
-        Return Datos.Tabla(Columnas & " WHERE (CAST(@d AS timestamp) IS NULL OR v.fecha_fin >= @d) AND (CAST(@e AS varchar(2)) IS NULL OR v.codigo_estado = @e) ORDER BY v.fecha_inicio DESC",
-                           "@d", DocumentoVenta_BL.Fecha(Desde), "@e", If(IsDBNull(Codigo_Estado), Nothing, Codigo_Estado))
+    ''' <summary>All the rules; the screen's dates, when set, keep the rules in force on some day of the range.</summary>
+    Public Function traerTodos(ByVal Desde As Object, ByVal Hasta As Object) As DataTable
+        Return Datos.Tabla(Columnas & " WHERE (CAST(@d AS timestamp) IS NULL OR v.fecha_fin >= @d) AND (CAST(@h AS timestamp) IS NULL OR v.fecha_inicio <= @h) ORDER BY v.fecha_inicio DESC",
+                           "@d", DocumentoVenta_BL.Fecha(Desde), "@h", DocumentoVenta_BL.Fecha(Hasta))
     End Function
 
     ''' <summary>The rule's own brands (0: none; the screen adds rows to this table).</summary>
