@@ -88,7 +88,7 @@ Public Class ParametrosPuntos
                                             If p.Name = ctrl.tag Then
                                                 ctrl.editvalue = p.GetValue(BE, Nothing)
                                             End If
-                                        ElseIf controlValido(c) Then
+                                        ElseIf controlValido(c) AndAlso controlVSentidad(p.Name, ctrl.tag) Then
                                             ctrl.editvalue = p.GetValue(BE, Nothing)
                                         End If
                                     Next

@@ -155,7 +155,7 @@ Public Class ValesConsumoAutomaticosEdit
                                             End If
 
                                         Else
-                                            If controlValido(objCntr) Then
+                                            If controlValido(objCntr) AndAlso propiedad.Name = objCntr4.tag Then
                                                 objCntr4.editvalue = propiedad.GetValue(BE, Nothing)
                                             End If
                                         End If
@@ -163,7 +163,7 @@ Public Class ValesConsumoAutomaticosEdit
                                     Next
 
                                 Else
-                                    If controlValido(objCntr3) Then
+                                    If controlValido(objCntr3) AndAlso propiedad.Name = objCntr3.tag Then
                                         objCntr3.editvalue = propiedad.GetValue(BE, Nothing)
                                     End If
                                 End If
@@ -171,7 +171,7 @@ Public Class ValesConsumoAutomaticosEdit
                             Next
 
                         Else
-                            If controlValido(objCntr2) Then
+                            If controlValido(objCntr2) AndAlso propiedad.Name = objCntr2.tag Then
                                 objCntr2.editvalue = propiedad.GetValue(BE, Nothing)
                             End If
                         End If
@@ -179,7 +179,7 @@ Public Class ValesConsumoAutomaticosEdit
                     Next
 
                 Else
-                    If controlValido(objCntr) Then
+                    If controlValido(objCntr) AndAlso propiedad.Name = objCntr.tag Then
                         objCntr.editvalue = propiedad.GetValue(BE, Nothing)
                     End If
                 End If
@@ -210,11 +210,13 @@ Public Class ValesConsumoAutomaticosEdit
         Dim BEMarcas As ValeAutomatico_BE.MarcasBE
         Dim listMarcas As New List(Of ValeAutomatico_BE.MarcasBE)
 
-        ' Every store row is sent, whether or not a store was picked in it.
+        ' Only store rows in which a store was picked are sent.
         For Each fila As DataRow In TBMarcas.Rows
-            BEMarcas = New ValeAutomatico_BE.MarcasBE
-            BEMarcas.codigo_marca = fila.Item("codigo_marca")
-            listMarcas.Add(BEMarcas)
+            If Not IsDBNull(fila.Item("codigo_marca")) Then
+                BEMarcas = New ValeAutomatico_BE.MarcasBE
+                BEMarcas.codigo_marca = fila.Item("codigo_marca")
+                listMarcas.Add(BEMarcas)
+            End If
         Next
         BE.marcas = listMarcas
 
@@ -349,7 +351,7 @@ Public Class ValesConsumoAutomaticosEdit
     Private Sub btnEliminarMarca_Click(sender As Object, e As EventArgs) Handles btnEliminarMarca.Click
 
         ' A store code above zero marks the row as holding a chosen store.
-        If gvMarcas.GetFocusedRowCellValue("codigo_marca") > 0 Then
+        If IsDBNull(gvMarcas.GetFocusedRowCellValue("codigo_marca")) OrElse gvMarcas.GetFocusedRowCellValue("codigo_marca") > 0 Then
             If MessageBox.Show("Eliminar el Registro", "Eliminar", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
                 AlertControl1.Show(Me, "Eliminado", "Se elimino el Registro", "ok", My.Resources.ok)
                 gvMarcas.DeleteSelectedRows()
