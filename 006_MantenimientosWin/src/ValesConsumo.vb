@@ -192,6 +192,7 @@ Public Class ValesConsumo
     ''' This handler runs on DoubleClick, not Click.
     ''' </summary>
     Private Sub gcPrincipal_Click(sender As Object, e As EventArgs) Handles gcPrincipal.DoubleClick
+        If hiloDatos.IsBusy Then Exit Sub
         editar()
     End Sub
 End Class

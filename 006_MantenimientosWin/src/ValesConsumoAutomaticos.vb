@@ -181,6 +181,7 @@ Public Class ValesConsumoAutomaticos
         inicio()
     End Sub
     Private Sub gcPrincipal_Click(sender As Object, e As EventArgs) Handles gcPrincipal.DoubleClick
+        If hiloDatos.IsBusy Then Exit Sub
         editar()
     End Sub
 

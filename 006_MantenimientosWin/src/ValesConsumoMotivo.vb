@@ -244,6 +244,7 @@ Public Class ValesConsumoMotivo
     ''' Any click on the grid opens the editor for the focused row.
     ''' </summary>
     Private Sub gcPrincipal_Click(sender As Object, e As EventArgs) Handles gcPrincipal.Click
+        If hiloDatos.IsBusy Then Exit Sub
         editar()
     End Sub
 
