@@ -37,11 +37,11 @@ Public Class ValesConsumoPos
         End Try
     End Sub
     Public Sub Aceptar()
-        ' buscar_vale overwrites this Tag when a number is present. VB treats an empty string as
-        ' equal to Nothing, so blank input skips the lookup.
+        ' buscar_vale overwrites this Tag, setting "0" when the number is blank or not found. VB
+        ' treats an empty string as equal to Nothing.
         Me.Tag = "1"
-        If txtNumero.EditValue <> Nothing Then buscar_vale()
-        Me.Close()
+        buscar_vale()
+        If Me.Tag = "1" Then Me.Close()
     End Sub
 
     Public Sub Salir()
@@ -53,7 +53,6 @@ Public Class ValesConsumoPos
         Dim frm As New ValeConsumoPosBuscador
         ' Only idvale, importe and numero_vale come back from the finder. acreedor stays unset on
         ' this path.
-        Me.Close()
         frm.idPersona = idPersona
         frm.ShowDialog()
         If frm.Tag = "1" Then
