@@ -53,6 +53,7 @@ Public Class VendedorEdit
                 BE = ClienteVendedor_BL.Obtener(_Id_Registro)
                 txtDesc.EditValue = BE.Vendedor
                 txtNroDoc.EditValue = BE.Documento_Identidad
+                txtTelefono.EditValue = BE.Telefono
                 chEstado.EditValue = BE.Codigo_Estado
                 cboCliente.Codigo = BE.Idpersona
                 ' Assigning the zone raises cbZona_EditValueChanged, which fills the area list for
@@ -85,8 +86,9 @@ Public Class VendedorEdit
 
     Sub Grabar()
         Try
-            ' A document that is already registered stops the save before any other check runs.
-            If ClienteVendedor_BL.Validar_Vendedor_NroDoc(txtNroDoc.EditValue) Then
+            ' A new or changed document that is already registered stops the save before any
+            ' other check runs.
+            If (_Id_Registro = 0 OrElse CStr(txtNroDoc.EditValue) <> CStr(BE.Documento_Identidad)) AndAlso ClienteVendedor_BL.Validar_Vendedor_NroDoc(txtNroDoc.EditValue) Then
                 AlertControl1.Show(Me, "Denegado", "El documento de identidad ya fue registrado.", "", My.Resources.problema)
                 Exit Sub
             End If
@@ -110,15 +112,15 @@ Public Class VendedorEdit
 
                 ' A zone counts as missing when there is no value, the value is 0, or there is no
                 ' display text, such as a value not in the current list.
-                If cbZona Is Nothing Or cbZona.EditValue Is Nothing Or CInt(cbZona.EditValue) = 0 Or cbZona.Text = "" Then
+                If cbZona Is Nothing Or cbZona.EditValue Is Nothing Or Val(cbZona.EditValue) = 0 Or cbZona.Text = "" Then
                     ceduma = 0
                 End If
 
-                If cbArea Is Nothing Or cbArea.EditValue Is Nothing Or CInt(cbArea.EditValue) = 0 Or cbArea.Text = "" Then
+                If cbArea Is Nothing Or cbArea.EditValue Is Nothing Or Val(cbArea.EditValue) = 0 Or cbArea.Text = "" Then
                     cedua = 0
                 End If
 
-                If cbModulo Is Nothing Or cbModulo.EditValue Is Nothing Or CInt(cbModulo.EditValue) = 0 Or cbModulo.Text = "" Then
+                If cbModulo Is Nothing Or cbModulo.EditValue Is Nothing Or Val(cbModulo.EditValue) = 0 Or cbModulo.Text = "" Then
                     cedum = 0
                 End If
 
