@@ -27,6 +27,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
 
     Sub Imprimir_Ticket_PagoNC(ByVal NroDoc As String, ByVal Imprimir As Boolean)
 
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
 
             Dim Total_Gift_Card As Decimal = 0
@@ -115,7 +116,6 @@ Partial Public Class VentaRapidaNuevaNCLocal
 
             Dim fileName As String
 
-            Dim sw As System.IO.StreamWriter
             If (ConfigurationManager.AppSettings("IsFacElectronica").Equals("1")) Then
                 fileName = (ConfigurationManager.AppSettings("TXT") + CStr(Rnd()) + ".txt")
                 ' Electronic files are opened for append in UTF-16; plain tickets use
@@ -472,6 +472,9 @@ Partial Public Class VentaRapidaNuevaNCLocal
                         _bitmap = Image.FromFile(imageFile)
                     Else
                     End If
+                    If _bitmap IsNot Nothing Then
+                        _bitmap.Dispose()
+                    End If
                 End If
 
                 ' The component receives the text file, the document code and the raw
@@ -481,6 +484,9 @@ Partial Public Class VentaRapidaNuevaNCLocal
             End If
 
         Catch ex As Exception
+            If sw IsNot Nothing Then
+                sw.Close()
+            End If
             ' Any failure ends in this alert showing only the exception message; nothing is
             ' rethrown to the caller.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
