@@ -141,10 +141,10 @@ Partial Public Class VentaRapidaNuevaNCLocal
                     Actualizar(GridView2.GetFocusedRowCellValue("codigo_producto"), GridView2.GetFocusedRowCellValue("secuencia"))
                 Else
                     AlertControl1.Show(Me, "Error", "La cantidad no puede ser mayor al saldo", "error", My.Resources.Resources.problema)
-                    ' RejectChanges rolls back every uncommitted edit in Tabla, not just this
-                    ' cell. Rows go back to their state at the last AcceptChanges below, and the
+                    ' RejectChanges rolls back the uncommitted edits of the focused row only. The
+                    ' row goes back to its state at the last AcceptChanges below, and the
                     ' totals are then recomputed from the restored quantity.
-                    Tabla.RejectChanges()
+                    GridView2.GetFocusedDataRow().RejectChanges()
                     Actualizar(GridView2.GetFocusedRowCellValue("codigo_producto"), GridView2.GetFocusedRowCellValue("secuencia"))
                     Actualizar_Labels()
                     GridView2.BestFitColumns()
@@ -277,7 +277,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
                     Else
                         fileExistsE = My.Computer.FileSystem.FileExists((System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos")))
                         If fileExistsE = True Then
-                            peFoto.Image = Image.FromFile(((System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))))
+                            Asignar_Foto(System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                         Else
 
                         End If
@@ -285,14 +285,14 @@ Partial Public Class VentaRapidaNuevaNCLocal
                 Else
                     fileExistsG = My.Computer.FileSystem.FileExists(((System.Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") + Codigo_Generico) & ".JPG"))
                     If fileExistsG = True Then
-                        peFoto.Image = Image.FromFile(((System.Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") + Codigo_Generico) & ".JPG"))
+                        Asignar_Foto((System.Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") + Codigo_Generico) & ".JPG")
                     Else
                         If System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                             Exit Sub
                         Else
                             fileExistsE = My.Computer.FileSystem.FileExists((System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos")))
                             If fileExistsE = True Then
-                                peFoto.Image = Image.FromFile(((System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))))
+                                Asignar_Foto(System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                             Else
 
                             End If
@@ -302,7 +302,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
             Else
                 fileExistsP = My.Computer.FileSystem.FileExists(((System.Configuration.ConfigurationManager.AppSettings("ruta_productos_pos") + Codigo_Producto) & ".JPG"))
                 If fileExistsP = True Then
-                    peFoto.Image = Image.FromFile(((System.Configuration.ConfigurationManager.AppSettings("ruta_productos_pos") + Codigo_Producto) & ".JPG"))
+                    Asignar_Foto((System.Configuration.ConfigurationManager.AppSettings("ruta_productos_pos") + Codigo_Producto) & ".JPG")
                 Else
                     If System.Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") = "" Or System.Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") = "\" Then
                         If System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
@@ -310,7 +310,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
                         Else
                             fileExistsE = My.Computer.FileSystem.FileExists((System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos")))
                             If fileExistsE = True Then
-                                peFoto.Image = Image.FromFile(((System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))))
+                                Asignar_Foto(System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                             Else
 
                             End If
@@ -318,14 +318,14 @@ Partial Public Class VentaRapidaNuevaNCLocal
                     Else
                         fileExistsG = My.Computer.FileSystem.FileExists(((System.Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") + Codigo_Generico) & ".JPG"))
                         If fileExistsG = True Then
-                            peFoto.Image = Image.FromFile(((System.Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") + Codigo_Generico) & ".JPG"))
+                            Asignar_Foto((System.Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") + Codigo_Generico) & ".JPG")
                         Else
                             If System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                                 Exit Sub
                             Else
                                 fileExistsE = My.Computer.FileSystem.FileExists((System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos")))
                                 If fileExistsE = True Then
-                                    peFoto.Image = Image.FromFile(((System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))))
+                                    Asignar_Foto(System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                                 Else
 
                                 End If
@@ -341,5 +341,11 @@ Partial Public Class VentaRapidaNuevaNCLocal
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.Resources.problema)
         End Try
 
+    End Sub
+
+    Private Sub Asignar_Foto(ByVal ruta As String)
+        Dim anterior As Image = peFoto.Image
+        peFoto.Image = Image.FromFile(ruta)
+        If anterior IsNot Nothing Then anterior.Dispose()
     End Sub
 End Class

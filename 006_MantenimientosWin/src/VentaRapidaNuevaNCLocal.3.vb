@@ -157,6 +157,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
                 Actualizar_Labels()
 
             Next
+            Tabla.AcceptChanges()
 
             GridControl1.DataSource = Tabla
             GridView2.BestFitColumns()
