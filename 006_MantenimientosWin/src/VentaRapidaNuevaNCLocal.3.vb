@@ -218,6 +218,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
 
     End Sub
     Public Sub Imprimir_Ticket_Recaudacion_Reversa(ByVal ticket_recaudacion As Integer)
+        Dim librillo As System.IO.StreamWriter = Nothing
         Try
 
             Dim base_imponible As String
@@ -282,7 +283,6 @@ Partial Public Class VentaRapidaNuevaNCLocal
             End If
 
             Dim archivo As String
-            Dim librillo As System.IO.StreamWriter
             ' Randomize seeds Rnd, so each print gets a differently named file in the output
             ' folder.
             Randomize()
@@ -387,6 +387,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
             Dim bl As New TelviZo.BusinessLogic.ImpresionTicket_BL
             bl.ImprimirTicket(archivo, BETicketRecaudacion.EAN, CStr(1))
         Catch ex As Exception
+            If librillo IsNot Nothing Then librillo.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
