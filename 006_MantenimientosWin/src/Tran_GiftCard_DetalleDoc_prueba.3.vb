@@ -35,16 +35,16 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
                 ' AddYears turns "29/02" into 28 February in non-leap years.
                 If Now.Date > CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000").AddYears(Now.Year - 2000).Date Then
                     ' When this year's birthday has already passed, days elapsed are compared with
-                    ' dias_antes_onomastico_pos. Example: birthday 05/03, today 08/03 gives 3
+                    ' dias_despues_onomastico_pos. Example: birthday 05/03, today 08/03 gives 3
                     ' days.
-                    If Math.Abs(DateDiff(DateInterval.Day, Now, CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000").AddYears(Now.Year - 2000))) <= CDbl(ConfigurationManager.AppSettings("dias_antes_onomastico_pos")) Then
+                    If Math.Abs(DateDiff(DateInterval.Day, Now, CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000").AddYears(Now.Year - 2000))) <= CDbl(ConfigurationManager.AppSettings("dias_despues_onomastico_pos")) Then
                         frm.Cumpleanio = busGeneral.Tabla.Rows(0).Item("cumpleanio")
                         frm.ShowDialog()
                     End If
                 Else
                     ' When the birthday is still ahead, days remaining are compared with
-                    ' dias_despues_onomastico_pos.
-                    If Math.Abs(DateDiff(DateInterval.Day, CDate((busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000")).AddYears(Now.Year - 2000), Now)) <= CDbl(ConfigurationManager.AppSettings("dias_despues_onomastico_pos")) Then
+                    ' dias_antes_onomastico_pos.
+                    If Math.Abs(DateDiff(DateInterval.Day, CDate((busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000")).AddYears(Now.Year - 2000), Now)) <= CDbl(ConfigurationManager.AppSettings("dias_antes_onomastico_pos")) Then
                         frm.Cumpleanio = busGeneral.Tabla.Rows(0).Item("cumpleanio")
                         frm.ShowDialog()
                     End If

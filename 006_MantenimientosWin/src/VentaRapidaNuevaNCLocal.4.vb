@@ -41,7 +41,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
             Dim Total_MN As Decimal = 0
             Dim Total_MEx As Decimal = 0
             Total_MN = S_Total + T_Inafecto
-            Total_MEx = D_Total
+            Total_MEx = IIf(Total_MN = 0, 0, Total_MN / ConfigurationManager.AppSettings("tipo_cambio_pos"))
 
             lbSoles.Text = ConfigurationManager.AppSettings("moneda_mn") & " " & Format(S_Total, "n")
             lbDolares.Text = ConfigurationManager.AppSettings("moneda_me") & " " & Format(D_Total, "n")
@@ -115,21 +115,22 @@ Partial Public Class VentaRapidaNuevaNCLocal
 
         If ConfigurationManager.AppSettings("flag_saludo_onomastico_pos") = "S" And busGeneral.Tabla.Rows(0)("cumpleanio") <> "" Then
             ' cumpleanio holds day and month as "dd/MM" and is compared with today's date. Adding
-            ' the current year makes a date that CDate parses using the current culture.
+            ' the leap year 2000, moved to this year, makes a date that CDate parses using the
+            ' current culture, 29/02 too.
             If busGeneral.Tabla.Rows(0)("cumpleanio") = Now.Day.ToString("00") & "/" & Now.Month.ToString("00") Then
 
                 Dim frm As New Onomastico
                 frm.Cumpleanio = busGeneral.Tabla.Rows(0)("cumpleanio")
                 frm.ShowDialog()
 
-            ElseIf Now.Date > CDate(busGeneral.Tabla.Rows(0)("cumpleanio") & "/" & Now.Year).Date Then
-                If Math.Abs(DateDiff(DateInterval.Day, Now, CDate(busGeneral.Tabla.Rows(0)("cumpleanio") & "/" & Now.Year))) <= ConfigurationManager.AppSettings("dias_antes_onomastico_pos") Then
+            ElseIf Now.Date > CDate(busGeneral.Tabla.Rows(0)("cumpleanio") & "/2000").AddYears(Now.Year - 2000).Date Then
+                If Math.Abs(DateDiff(DateInterval.Day, Now, CDate(busGeneral.Tabla.Rows(0)("cumpleanio") & "/2000").AddYears(Now.Year - 2000))) <= ConfigurationManager.AppSettings("dias_despues_onomastico_pos") Then
                     Dim frm As New Onomastico
                     frm.Cumpleanio = busGeneral.Tabla.Rows(0)("cumpleanio")
                     frm.ShowDialog()
                 End If
             Else
-                If Math.Abs(DateDiff(DateInterval.Day, CDate(busGeneral.Tabla.Rows(0)("cumpleanio") & "/" & Now.Year), Now)) <= ConfigurationManager.AppSettings("dias_despues_onomastico_pos") Then
+                If Math.Abs(DateDiff(DateInterval.Day, CDate(busGeneral.Tabla.Rows(0)("cumpleanio") & "/2000").AddYears(Now.Year - 2000), Now)) <= ConfigurationManager.AppSettings("dias_antes_onomastico_pos") Then
                     Dim frm As New Onomastico
                     frm.Cumpleanio = busGeneral.Tabla.Rows(0)("cumpleanio")
                     frm.ShowDialog()

@@ -42,13 +42,13 @@ Partial Public Class VentaRapidaRetailEdit
                 SaludoOnomastico.Cumpleanio = busGeneral.Tabla.Rows(0)("cumpleanio")
                 SaludoOnomastico.ShowDialog()
             ElseIf Now.Date > CDate(busGeneral.Tabla.Rows(0)("cumpleanio") & "/2000").AddYears(Now.Year - 2000).Date Then
-                If Math.Abs(DateDiff(DateInterval.Day, Now, CDate(busGeneral.Tabla.Rows(0)("cumpleanio") & "/2000").AddYears(Now.Year - 2000))) <= CDbl(ConfigurationManager.AppSettings("dias_antes_onomastico_pos")) Then
+                If Math.Abs(DateDiff(DateInterval.Day, Now, CDate(busGeneral.Tabla.Rows(0)("cumpleanio") & "/2000").AddYears(Now.Year - 2000))) <= CDbl(ConfigurationManager.AppSettings("dias_despues_onomastico_pos")) Then
                     Dim SaludoOnomastico As New Onomastico
                     SaludoOnomastico.Cumpleanio = busGeneral.Tabla.Rows(0)("cumpleanio")
                     SaludoOnomastico.ShowDialog()
                 End If
             Else
-                If Math.Abs(DateDiff(DateInterval.Day, CDate(busGeneral.Tabla.Rows(0)("cumpleanio") & "/2000").AddYears(Now.Year - 2000), Now)) <= CDbl(ConfigurationManager.AppSettings("dias_despues_onomastico_pos")) Then
+                If Math.Abs(DateDiff(DateInterval.Day, CDate(busGeneral.Tabla.Rows(0)("cumpleanio") & "/2000").AddYears(Now.Year - 2000), Now)) <= CDbl(ConfigurationManager.AppSettings("dias_antes_onomastico_pos")) Then
                     Dim SaludoOnomastico As New Onomastico
                     SaludoOnomastico.Cumpleanio = busGeneral.Tabla.Rows(0)("cumpleanio")
                     SaludoOnomastico.ShowDialog()

@@ -342,15 +342,15 @@ Partial Public Class VentaRapidaRetailEditLocal
                 FormOnomastico.Cumpleanio = busGeneral.Tabla.Rows(0).Item("cumpleanio")
                 FormOnomastico.ShowDialog()
             ElseIf Now.Date > CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000").AddYears(Now.Year - 2000).Date Then
-                If (Math.Abs(DateDiff(DateInterval.Day, Now, CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000").AddYears(Now.Year - 2000)))) <= (ConfigurationManager.AppSettings("dias_antes_onomastico_pos")) Then
+                If (Math.Abs(DateDiff(DateInterval.Day, Now, CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000").AddYears(Now.Year - 2000)))) <= (ConfigurationManager.AppSettings("dias_despues_onomastico_pos")) Then
                     Dim FormOnomastico As New Onomastico()
                     FormOnomastico.Cumpleanio = busGeneral.Tabla.Rows(0).Item("cumpleanio")
                     FormOnomastico.ShowDialog()
                 End If
             Else
                 ' An upcoming birthday this year is checked against
-                ' dias_despues_onomastico_pos.
-                If (Math.Abs(DateDiff(DateInterval.Day, CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000").AddYears(Now.Year - 2000), Now))) <= (ConfigurationManager.AppSettings("dias_despues_onomastico_pos")) Then
+                ' dias_antes_onomastico_pos.
+                If (Math.Abs(DateDiff(DateInterval.Day, CDate(busGeneral.Tabla.Rows(0).Item("cumpleanio") & "/2000").AddYears(Now.Year - 2000), Now))) <= (ConfigurationManager.AppSettings("dias_antes_onomastico_pos")) Then
                     Dim FormOnomastico As New Onomastico()
                     FormOnomastico.Cumpleanio = busGeneral.Tabla.Rows(0).Item("cumpleanio")
                     FormOnomastico.ShowDialog()
