@@ -307,10 +307,18 @@ Partial Public Class VentaRapidaNuevaNCLocal
                             If x_confirmacion.Tag = "1" Then
 
                                 If x_confirmacion.Respuesta = False Then
+                                    AlertControl1.Show(Me, "Nuevo Registro", "Se grabo el documento Nota de Credito", "Ok", My.Resources.ok)
+                                    Me.Tag = "1"
+                                    Me.Close()
+                                    Exit Sub
                                 End If
 
                             End If
                         Else
+                            AlertControl1.Show(Me, "Nuevo Registro", "Se grabo el documento Nota de Credito", "Ok", My.Resources.ok)
+                            Me.Tag = "1"
+                            Me.Close()
+                            Exit Sub
                         End If
                     End If
                 Else
@@ -338,6 +346,12 @@ Partial Public Class VentaRapidaNuevaNCLocal
                 Grabar_Movimiento()
 
                 Dim CodigoDocumentoVenta As Integer = DocumentoVenta_BL.NuevoComercial(BE, BE_Kardex, BE_Mov_CuentaBanco)
+                If CodigoDocumentoVenta = 0 Then
+                    AlertControl1.Show(Me, "Error", "No se grabo el registro", "error", My.Resources.problema)
+                    Me.Tag = "0"
+                    Close()
+                    Exit Sub
+                End If
                 ' Only the manual codes "001" and "002" go to the preprinted form. Every other
                 ' code prints a ticket.
                 If Codigo_Doc <> "001" And Codigo_Doc <> "002" Then
