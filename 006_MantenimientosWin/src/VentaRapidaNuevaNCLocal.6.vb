@@ -220,7 +220,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
             Dim report As New Reportes.Win.RptDocumentoVenta
             ' LoadLayout reads the layout from a file, so the stored template is written to a
             ' temporary path first.
-            Dim ArchivoRepx As String = My.Computer.FileSystem.GetTempFileName + "_repx"
+            Dim ArchivoRepx As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "_repx"
 
             Dim serie As New Documento_Serie_BE
             Dim ObjPlantilla As New Plantilla_BE
@@ -237,6 +237,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
             report.LoadLayout(ArchivoRepx)
             report.SqlConnection1.ConnectionString = General.Conexion
             report.DataSource = dsRpt
+            File.Delete(ArchivoRepx)
 
 
             ' flagPreImpreso shows a preview; otherwise the report goes straight to the printer.
@@ -347,7 +348,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
             dsRpt.Tables(0).AcceptChanges()
             'SETEO DEL REPORTE
             Dim report As New Reportes.Win.RptDocumentoVenta
-            Dim ArchivoRepx As String = My.Computer.FileSystem.GetTempFileName + "_repx"
+            Dim ArchivoRepx As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) + "_repx"
 
             Dim serie As New Documento_Serie_BE
             Dim ObjPlantilla As New Plantilla_BE
@@ -362,6 +363,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
             report.LoadLayout(ArchivoRepx)
             report.SqlConnection1.ConnectionString = General.Conexion
             report.DataSource = dsRpt
+            File.Delete(ArchivoRepx)
             If flagPreImpreso = True Then
                 report.ShowPreview()
             Else

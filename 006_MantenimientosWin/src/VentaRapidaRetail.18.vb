@@ -149,7 +149,7 @@ Partial Public Class VentaRapidaRetail
 
 
             Dim report As New Reportes.Win.RptDocumentoVenta
-            Dim archivoReporte As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+            Dim archivoReporte As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_repx"
 
             Dim be_doc_serie As New Documento_Serie_BE
             Dim be_plantilla As New Plantilla_BE
@@ -168,6 +168,7 @@ Partial Public Class VentaRapidaRetail
             System.IO.File.WriteAllText(archivoReporte, be_plantilla.Archivo)
 
             report.LoadLayout(archivoReporte)
+            System.IO.File.Delete(archivoReporte)
 
             ' These are set after LoadLayout so that values saved in the layout do not replace the
             ' current connection and data.
@@ -240,11 +241,12 @@ Partial Public Class VentaRapidaRetail
         Next
 
 
-        Dim archivoReporte As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+        Dim archivoReporte As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_repx"
 
         System.IO.File.WriteAllText(archivoReporte, CStr(TBSeries.Rows(0).Item("archivo")))
 
         report.LoadLayout(archivoReporte)
+        System.IO.File.Delete(archivoReporte)
         report.SqlConnection1.ConnectionString = General.Conexion
 
         report.DataSource = ds

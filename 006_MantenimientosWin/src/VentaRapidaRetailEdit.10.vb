@@ -334,8 +334,8 @@ Partial Public Class VentaRapidaRetailEdit
             X_DS.Tables(0).AcceptChanges()
 
             Dim rpt As New Reportes.Win.RptDocumentoVenta()
-            ' The layout is written to a separate path built from the temp file name plus "_repx".
-            Dim TempFile As String = My.Computer.FileSystem.GetTempFileName & "_repx"
+            ' The layout is written to a random name in the temp folder plus "_repx".
+            Dim TempFile As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_repx"
             Dim BE_Serie As New Documento_Serie_BE
 
             Dim Plantilla As New Plantilla_BE
@@ -345,6 +345,7 @@ Partial Public Class VentaRapidaRetailEdit
 
             System.IO.File.WriteAllText(TempFile, Plantilla.Archivo)
             rpt.LoadLayout(TempFile)
+            System.IO.File.Delete(TempFile)
 
             rpt.SqlConnection1.ConnectionString = General.Conexion
             rpt.DataSource = X_DS

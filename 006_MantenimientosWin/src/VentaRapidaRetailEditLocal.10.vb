@@ -376,9 +376,8 @@ Partial Public Class VentaRapidaRetailEditLocal
 
             Dim templateFile As String
 
-            ' GetTempFileName creates its own empty file. The suffixed name is a second file, and
-            ' the template is written there.
-            templateFile = My.Computer.FileSystem.GetTempFileName() & "_repx"
+            ' The template is written to a random name in the temp folder plus "_repx".
+            templateFile = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_repx"
             Dim BESerie As New Documento_Serie_BE
             Dim BE_Plantilla As New Plantilla_BE
             BESerie = TelviZo.BusinessLogic.Documento_Serie_BL.traerSerie(BE.Codigo_Documento, BE.Numero_Serie, 0)
@@ -388,6 +387,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             IO.File.WriteAllText(templateFile, BE_Plantilla.Archivo)
 
             Rp1.LoadLayout(templateFile)
+            IO.File.Delete(templateFile)
 
             ' Set after LoadLayout so the connection stored in the layout does not replace it.
             Rp1.SqlConnection1.ConnectionString = Conexion
