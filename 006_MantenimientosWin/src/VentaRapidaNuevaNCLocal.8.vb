@@ -61,7 +61,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
             Randomize()
             Dim ruta As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
 
-            Dim monitor As StreamWriter = File.CreateText(ruta)
+            Using monitor As StreamWriter = File.CreateText(ruta)
             monitor.WriteLine(ChrW(27) & "!" & ChrW(17)) ' PARA HACERLO MAS ANCHO
             monitor.WriteLine(Centrar_Impresion(ConfigurationManager.AppSettings("nombre_tienda_pos"), cant_caracteres))
             objPos.TextoCentro(ConfigurationManager.AppSettings("nombre_tienda_pos"))
@@ -271,6 +271,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
             Catch ex As Exception
                 AlertControl1.Show(Me, "Error", ex.Message)
             End Try
+            End Using
 
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", ex.Message)

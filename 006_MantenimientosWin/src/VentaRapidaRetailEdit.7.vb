@@ -13,6 +13,7 @@ Partial Public Class VentaRapidaRetailEdit
         Dim TI As String
         Dim cant_itmx As Integer
 
+        Dim fileName As System.IO.StreamWriter = Nothing
         Try
             If System.Configuration.ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") Then
                 If System.Configuration.ConfigurationManager.AppSettings("idempresa") = 4 Then
@@ -24,7 +25,6 @@ Partial Public Class VentaRapidaRetailEdit
             ' Every padded or centred line assumes a 40-character paper width.
             Dim long_linea As Integer = 40
 
-            Dim fileName As System.IO.StreamWriter
             Dim narchivo As String
 
             Dim dr As DataRow
@@ -306,6 +306,7 @@ Partial Public Class VentaRapidaRetailEdit
             End If
 
         Catch ex As Exception
+            If fileName IsNot Nothing Then fileName.Close()
             ' Any failure, including a missing setting or a short Documento_Ref, is reported here
             ' and not rethrown.
             AlertControl1.Show(Me, "Error", ex.Message)

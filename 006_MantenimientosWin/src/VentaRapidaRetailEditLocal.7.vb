@@ -17,6 +17,7 @@ Partial Public Class VentaRapidaRetailEditLocal
     Inherits DevExpress.XtraEditors.XtraForm
 
     Sub Imprimir_Ticket_NC(ByVal NroDoc As String, Imprimir As Boolean)
+        Dim objStreamWriter As StreamWriter = Nothing
         Try
             If System.Configuration.ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") Then
 
@@ -29,7 +30,6 @@ Partial Public Class VentaRapidaRetailEditLocal
             Dim NroLineas As Integer = 40
             Randomize()
             Dim ArchivoNombre As String = System.Configuration.ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim objStreamWriter As StreamWriter
             objStreamWriter = File.CreateText(ArchivoNombre)
 
             If System.Configuration.ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") Then
@@ -260,6 +260,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             End If
 
         Catch ex As System.Exception
+            If objStreamWriter IsNot Nothing Then objStreamWriter.Close()
             AlertControl1.Show(Me, "Error", ex.Message)
         End Try
     End Sub
