@@ -201,7 +201,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
             Fecha_NC = BE_Central.Fecha
             Saldo_NC = BE_Central.Saldo
             Codigo_Movimiento_Caja_Ref = BE_Central.Idtransaccion
-            Codigo_Transaccion_Ref = 0
+            Codigo_Transaccion_Ref = BE_Central.Codigo_Transaccion
             If BE_Central.Codigo_Estado = "05" Then
                 AlertControl1.Show(Me, "Error", "No se puede usar una Nota de Credito anulada ", "error", My.Resources.problema)
                 Exit Sub

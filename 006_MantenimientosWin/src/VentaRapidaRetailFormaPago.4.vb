@@ -320,10 +320,10 @@ Partial Public Class VentaRapidaRetailFormaPago
                 Validar_Panel_Cobranza()
                 Exit Sub
             Else
-                ' Remote notes are matched on the formatted number and the transaction code.
+                ' Remote notes are matched on the formatted number and the note's idtransaccion.
                 For Each Tabla_FPV_Row As DataRow In Tabla_FPV.Rows
                     If Tabla_FPV_Row("codigo_forma_pagoventa") = "004" Then
-                        If Tabla_FPV_Row("nc_documento") = Documento_NC And Tabla_FPV_Row("codigo_transaccion_ref") = BE_Central.Codigo_Transaccion Then
+                        If Tabla_FPV_Row("nc_documento") = Documento_NC And Tabla_FPV_Row("codigo_movimiento_caja_ref") = Codigo_Movimiento_Caja_Ref Then
                             AlertControl1.Show(Me, "Error", "No puede pagar con la misma Nota de Credito dos veces", "error", My.Resources.problema)
                             Validar_Panel_Cobranza()
                             Exit Sub
