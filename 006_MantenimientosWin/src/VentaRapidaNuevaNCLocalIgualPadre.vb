@@ -131,13 +131,14 @@ Public Class VentaRapidaNuevaNCLocalIgualPadre
 			If cboCodigo.Codigo <> Nothing Then
 				lblcomenntario.Text = ""
 
+				i = 0
 				For Each row As DataRow In TB.Rows
-					' Grid row i is read alongside TB row i, so this only pairs the right rows
-					' while the grid shows TB rows in their original order. The scanned product is
+					' The grid row for TB row i is looked up by its data source index, so sorting
+					' or filtering the grid does not change the pairing. The scanned product is
 					' always the first row of cboCodigo.Tabla.
-					If gvPrincipal.GetRowCellValue(i, "codigo_producto") = row("codigo_producto") And row("codigo_padre") = cboCodigo.Tabla.Rows(0)("codigo_padre") And row("cant_devolver").ToString <> "S" Then
-						If gvPrincipal.GetRowCellValue(i, "chkActivo") = True Then
-							If gvPrincipal.GetRowCellValue(i, "codigo_producto_new").ToString = "" Then
+					If gvPrincipal.GetRowCellValue(gvPrincipal.GetRowHandle(i), "codigo_producto") = row("codigo_producto") And row("codigo_padre") = cboCodigo.Tabla.Rows(0)("codigo_padre") And row("cant_devolver").ToString <> "S" Then
+						If gvPrincipal.GetRowCellValue(gvPrincipal.GetRowHandle(i), "chkActivo") = True Then
+							If gvPrincipal.GetRowCellValue(gvPrincipal.GetRowHandle(i), "codigo_producto_new").ToString = "" Then
 								' "S" in cant_devolver marks a row as matched. salir keeps only
 								' these rows, and the "Es Padre" column shows the flag.
 								row("cant_devolver") = "S"
