@@ -300,6 +300,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
             Actualizar(Dr("codigo_producto"))
             ActualizarLabels()
         Next
+        Tabla.AcceptChanges()
         ' The table is bound only after every row is prepared, so the grid never shows null
         ' stocks.
         GridControl1.DataSource = Tabla
