@@ -46,7 +46,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
             If System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
             Else
                 If My.Computer.FileSystem.FileExists(System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos")) Then
-                    Me.peFoto.Image = Image.FromFile(System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
+                    Me.CambiarFoto(System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                 Else
 
                 End If
@@ -56,12 +56,12 @@ Partial Public Class VentaRapidaNuevaNCRemoto
             ' setting must end with a path separator. Image.FromFile keeps the file locked until
             ' the image is disposed.
             If My.Computer.FileSystem.FileExists(System.Configuration.ConfigurationManager.AppSettings("ruta_productos_pos") + codigo_producto + ".JPG") Then
-                Me.peFoto.Image = Image.FromFile(System.Configuration.ConfigurationManager.AppSettings("ruta_productos_pos") + codigo_producto + ".JPG")
+                Me.CambiarFoto(System.Configuration.ConfigurationManager.AppSettings("ruta_productos_pos") + codigo_producto + ".JPG")
             Else
                 If System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                 Else
                     If My.Computer.FileSystem.FileExists(System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos")) Then
-                        Me.peFoto.Image = Image.FromFile(System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
+                        Me.CambiarFoto(System.Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                     Else
 
                     End If
@@ -83,6 +83,12 @@ Partial Public Class VentaRapidaNuevaNCRemoto
 
     End Sub
 
+    Private Sub CambiarFoto(ByVal ruta As String)
+        Dim anterior As Image = Me.peFoto.Image
+        Me.peFoto.Image = Image.FromFile(ruta)
+        If anterior IsNot Nothing Then anterior.Dispose()
+    End Sub
+
     Public Sub Actualizar(ByVal codigo_producto As String)
         ' Only the first row whose codigo_producto matches is recalculated, because of the Exit
         ' For below.
@@ -95,7 +101,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
                     ' (50 - 5) = 90.
                     r("importe_subtotal") = Math.Round(r.Item("cantidad") * (r.Item("precio_unitario") - ((r.Item("porc_descuento") / 100) * r.Item("precio_unitario"))))
                 Else
-                    r("importe_subtotal") = r.Item("saldo") * (r.Item("precio_unitario") - ((r.Item("porc_descuento") / 100) * r.Item("precio_unitario")))
+                    r("importe_subtotal") = r.Item("cantidad") * (r.Item("precio_unitario") - ((r.Item("porc_descuento") / 100) * r.Item("precio_unitario")))
                 End If
 
 
@@ -158,7 +164,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
                 ' Rows with zero or negative quantity are left out of the totals.
                 If r.Item("cantidad") > 0 Then
                     S_Total += r.Item("importe_total") 'Aqui esta el total del detalle
-                    T_Afecto += r.Item("importe_total")  'Aqui sumamos sin descontar ningun impuesto
+                    T_Afecto += r.Item("importe_total") - r.Item("total_inafecto")  'Aqui sumamos sin descontar ningun impuesto
                     T_Inafecto += r.Item("total_inafecto")
                 End If
             Next
@@ -175,6 +181,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
             End If
 
             S_Total -= Dcto
+            T_Afecto -= (txtDscto.EditValue / 100) * T_Afecto
 
             ' IIf evaluates both branches, so tipo_cambio_pos must parse as a number even when the
             ' total is 0.
@@ -184,8 +191,8 @@ Partial Public Class VentaRapidaNuevaNCRemoto
             lbDolares.Text = System.Configuration.ConfigurationManager.AppSettings("moneda_me") & " " & Format(D_Total, "n")
 
             If System.Configuration.ConfigurationManager.AppSettings("redondea_igv_pos") = "S" Then
-                ' T_Afecto here is the sum of line totals taken before the header discount, from
-                ' the loop above.
+                ' T_Afecto here is the sum of taxable line totals from the loop above, net of the
+                ' header discount.
                 Impuesto = Math.Round(T_Afecto - (T_Afecto / (1 + (IGV / 100))))
             Else
                 Impuesto = IIf(CDec(T_Afecto) = 0, 0, T_Afecto - (T_Afecto / (1 + (IGV / 100))))

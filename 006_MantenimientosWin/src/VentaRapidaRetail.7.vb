@@ -24,6 +24,7 @@ Partial Public Class VentaRapidaRetail
 
     Public Sub Datos_Producto(ByVal Codigo_Producto As String, ByVal Codigo_Generico As String)
         Try
+            Dim anterior As System.Drawing.Image = peFoto.Image
             VGridControl1.DataSource = Producto_POS_BL.Listar_Todos("", Definiciones.eTipoBusqueda.None, "", "", 0, 0, Codigo_Producto, "")
 
             ' The photo is chosen in this order: the product's own file, then the generic
@@ -67,6 +68,7 @@ Partial Public Class VentaRapidaRetail
             Else
             End If
 
+            If anterior IsNot Nothing AndAlso anterior IsNot peFoto.Image Then anterior.Dispose()
         Catch ex As Exception
 
             ' Any failure, including the product lookup, is shown as an alert and is not rethrown.

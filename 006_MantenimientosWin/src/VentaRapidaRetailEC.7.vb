@@ -5,6 +5,7 @@ Partial Class VentaRapidaRetailEC
 
     Sub Datos_Producto(Codigo_Producto As String, Codigo_Generico As String)
         Try
+            Dim anterior As System.Drawing.Image = peFoto.Image
             VGridControl1.DataSource = Producto_POS_BL.Listar_Todos("", Definiciones.eTipoBusqueda.Nada, "", "", Nothing, Nothing, Codigo_Producto, "")
             ' Image lookup order is product photo, then generic photo, then store logo. A folder
             ' setting that is empty or just "\" counts as unset and skips that step.
@@ -41,6 +42,7 @@ Partial Class VentaRapidaRetailEC
                     End If
                 End If
             End If
+            If anterior IsNot Nothing AndAlso anterior IsNot peFoto.Image Then anterior.Dispose()
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try

@@ -267,6 +267,7 @@ Partial Public Class VentaRapidaRetailEdit
     ''' </summary>
     Public Sub Datos_Producto(ByVal Codigo_Producto As String, ByVal Codigo_Generico As String)
         Try
+            Dim anterior As System.Drawing.Image = peFoto.Image
             VGridControl1.DataSource = Producto_BL.Listar_Todos(Codigo_Producto, eTipoBusqueda.Codigo, 0, 0, "", False, "", False, False, Nothing)
 
             If ConfigurationManager.AppSettings("ruta_productos_pos") = "" Or ConfigurationManager.AppSettings("ruta_productos_pos") = "\" Then
@@ -320,6 +321,7 @@ Partial Public Class VentaRapidaRetailEdit
                     End If
                 End If
             End If
+            If anterior IsNot Nothing AndAlso anterior IsNot peFoto.Image Then anterior.Dispose()
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
