@@ -8,6 +8,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
 
     Public Sub Imprimirticket(ByVal NroDoc As String, ByVal Imprimir As Boolean)
         Dim Total_Sum As Integer
+        Dim Archivohomologacion As StreamWriter = Nothing
         Try
             ' Receipt width used for centering, padding and rule lines.
             Dim Caracteres As Integer = 40
@@ -15,7 +16,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
             ' Rnd returns a value in [0,1), so the name looks like "0.7055475.txt". The setting is
             ' used as a plain prefix, so it must end with a path separator when it names a folder.
             Dim Direccion As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & CStr(Rnd()) & ".txt"
-            Dim Archivohomologacion As StreamWriter = File.CreateText(Direccion)
+            Archivohomologacion = File.CreateText(Direccion)
             'Definiendo el Font 
             'Para caracteres Grandes
             Archivohomologacion.WriteLine(Chr(27) & ChrW(33) & Chr(17))
@@ -128,6 +129,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
             End If
         Catch ex As Exception
             ' Errors are shown as an alert and are not rethrown.
+            If Archivohomologacion IsNot Nothing Then Archivohomologacion.Close()
             AlertControl1.Show(Me, "Error", ex.Message)
         End Try
     End Sub
@@ -149,6 +151,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
                     GrabarDocumento()
                 End If
             End If
+            frm.Dispose()
         End If
 
     End Sub
