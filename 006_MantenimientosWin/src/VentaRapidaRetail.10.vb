@@ -132,7 +132,10 @@ Partial Public Class VentaRapidaRetail
                 End If
                 If porcentaje_dscto_preferencial > 0 OrElse TBDsctoCat.Rows.Count > 0 Then
                     If porcentaje_dscto_preferencial = 0 Then
-                        porc_descuento_adicional = TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")(0)("porc_descuento_categoria")
+                        Dim filas_categoria() As DataRow = TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")
+                        If filas_categoria.Length > 0 Then
+                            porc_descuento_adicional = filas_categoria(0)("porc_descuento_categoria")
+                        End If
                     End If
                     ' The preferential discount wins only if the price it gives is strictly lower
                     ' than the engine's final price and the item is not in the exception list. For
@@ -237,7 +240,10 @@ Partial Public Class VentaRapidaRetail
                 End If
                 If porcentaje_dscto_preferencial > 0 OrElse TBDsctoCat.Rows.Count > 0 Then
                     If porcentaje_dscto_preferencial = 0 Then
-                        porc_descuento_adicional = TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")(0)("porc_descuento_categoria")
+                        Dim filas_categoria() As DataRow = TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")
+                        If filas_categoria.Length > 0 Then
+                            porc_descuento_adicional = filas_categoria(0)("porc_descuento_categoria")
+                        End If
                     End If
                     If Fila("flag_donacion") = "N" And Fila("flag_dscto") = "S" Then
                         If Fila("precio") - ((porcentaje_dscto_preferencial / 100) * Fila("precio")) < Datos.PRECIO_FINAL And (permitir_dscto_excepcion) Then
@@ -367,7 +373,10 @@ Partial Public Class VentaRapidaRetail
                 End If
                 If porcentaje_dscto_preferencial > 0 OrElse TBDsctoCat.Rows.Count > 0 Then
                     If porcentaje_dscto_preferencial = 0 Then
-                        porc_descuento_adicional = TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")(0)("porc_descuento_categoria")
+                        Dim filas_categoria() As DataRow = TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")
+                        If filas_categoria.Length > 0 Then
+                            porc_descuento_adicional = filas_categoria(0)("porc_descuento_categoria")
+                        End If
                     End If
                     ' Unlike the branch where IDMOTOR is positive, this compares against
                     ' precio_unitario, so a price edited by hand is the base here.

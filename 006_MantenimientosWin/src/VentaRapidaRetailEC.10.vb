@@ -107,10 +107,11 @@ Partial Public Class VentaRapidaRetailEC
                 ' set or any category discount rows exist.
                 If porcentaje_dscto_preferencial > 0 OrElse TBDsctoCat.Rows.Count > 0 Then
                     If porcentaje_dscto_preferencial = 0 Then
-                        ' TBDsctoCat must hold a row for this line's idcategoria, because indexing
-                        ' (0) on an empty Select result throws; when porcentaje_dscto_preferencial
-                        ' is 0 the table must also not be Nothing.
-                        porc_descuento_adicional = CDec(TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")(0)("porc_descuento_categoria"))
+                        ' A line whose idcategoria has no row in TBDsctoCat keeps the value it had.
+                        Dim filas_categoria() As DataRow = TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")
+                        If filas_categoria.Length > 0 Then
+                            porc_descuento_adicional = CDec(filas_categoria(0)("porc_descuento_categoria"))
+                        End If
                     End If
 
                     ' The preferential percentage wins only when the list price after it is
@@ -193,7 +194,10 @@ Partial Public Class VentaRapidaRetailEC
 
                 If porcentaje_dscto_preferencial > 0 OrElse TBDsctoCat.Rows.Count > 0 Then
                     If porcentaje_dscto_preferencial = 0 Then
-                        porc_descuento_adicional = CDec(TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")(0)("porc_descuento_categoria"))
+                        Dim filas_categoria() As DataRow = TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")
+                        If filas_categoria.Length > 0 Then
+                            porc_descuento_adicional = CDec(filas_categoria(0)("porc_descuento_categoria"))
+                        End If
                     End If
                     If Fila("flag_donacion") = "N" And Fila("flag_dscto") = "S" Then
                         ' If the preferential percentage does not win here, the engine percentages
@@ -301,7 +305,10 @@ Partial Public Class VentaRapidaRetailEC
 
                 If porcentaje_dscto_preferencial > 0 OrElse TBDsctoCat.Rows.Count > 0 Then
                     If porcentaje_dscto_preferencial = 0 Then
-                        porc_descuento_adicional = CDec(TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")(0)("porc_descuento_categoria"))
+                        Dim filas_categoria() As DataRow = TBDsctoCat.Select("idcategoria='" & Fila("idcategoria") & "'")
+                        If filas_categoria.Length > 0 Then
+                            porc_descuento_adicional = CDec(filas_categoria(0)("porc_descuento_categoria"))
+                        End If
                     End If
                     ' Unlike the other branches, this compares against precio_unitario, which may
                     ' be a price the cashier edited. With precio_unitario 80, a preferential 10
