@@ -116,6 +116,7 @@ Partial Public Class VentaRapidaRetail
                                         msj.Titulo = "DESCUENTO NO APLICABLE"
                                         msj.Mensaje = "La cantidad de Tickets excede la cantidad máxima de la promoción de descuento: " & iMotor.GLOSA
                                         msj.ShowDialog()
+                                        msj.Dispose()
                                         ' Ejecutar mensaje para indicar que ya no puede tomar descuento
                                         existeDescuento = False
                                         EstadoCantidadMaximaTicket = False
@@ -776,7 +777,7 @@ Partial Public Class VentaRapidaRetail
                 'EN TBDSCTOGLOBAL, QUITAR REPETIDOS Y ENTONCES ENVIAR A LA TABLA TEMPORAL QUE USA EL RESTO DEL PROGRAMA.
 
                 'Crear Tabla temporal sin duplicados, para no afectar el reso del programa
-                tmpTBDsctoGlobal = TBDsctoGlobal.AsEnumerable().Distinct().CopyToDataTable()
+                tmpTBDsctoGlobal = TBDsctoGlobal.AsEnumerable().Distinct(DataRowComparer.Default).CopyToDataTable()
             End If
 
         End If

@@ -752,9 +752,9 @@ Partial Public Class VentaRapidaRetailEC
             If estadoDsctGlobal = False Then
 
                 ' This is reached only after this pass added at least one row, so CopyToDataTable,
-                ' which throws on an empty sequence, always gets rows. Distinct on DataRow
-                ' compares references, so rows with equal values are all kept.
-                tmpTBDsctoGlobal = TBDsctoGlobal.AsEnumerable().Distinct().CopyToDataTable()
+                ' which throws on an empty sequence, always gets rows. DataRowComparer compares
+                ' the rows' values, so rows with equal values are kept once.
+                tmpTBDsctoGlobal = TBDsctoGlobal.AsEnumerable().Distinct(DataRowComparer.Default).CopyToDataTable()
                 'AGREGADO SOLO PARA REUTILIZAR ARCHIVO, PUEDE QUE AFECTE EN ALGUN LADO.
 
             End If
