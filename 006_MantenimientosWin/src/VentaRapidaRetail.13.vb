@@ -167,6 +167,8 @@ Partial Public Class VentaRapidaRetail
             If eliminarProducto.Tag = "1" Then
                 If eliminarProducto.Respuesta = True Then
                     Dim afectados = New ArrayList
+                    Dim codigoPadreEliminado = GridView2.GetFocusedRowCellValue("codigo_padre")
+                    Dim productoEliminado = GridView2.GetFocusedRowCellValue("producto")
                     ' When flag_icbper is "S", every row whose codigo_amarre equals this product
                     ' code is deleted along with the focused row.
                     If GridView2.GetFocusedRowCellValue("flag_icbper") = "S" Then
@@ -177,16 +179,16 @@ Partial Public Class VentaRapidaRetail
                         Tabla.AcceptChanges()
                     Else
                         ' When flag_icbper is "N" and the row has a codigo_amarre, every row
-                        ' sharing that codigo_amarre is deleted too.
+                        ' sharing that codigo_amarre is deleted, the focused row among them.
                         If GridView2.GetFocusedRowCellValue("flag_icbper") = "N" And GridView2.GetFocusedRowCellValue("codigo_amarre") <> "" Then
                             For Each Colum_row As DataRow In Tabla.Select("codigo_amarre='" + GridView2.GetFocusedRowCellValue("codigo_amarre") + "'")
                                 Colum_row.Delete()
                             Next
+                            Tabla.AcceptChanges()
+                        Else
                             GridView2.DeleteSelectedRows()
                             Tabla.AcceptChanges()
                         End If
-                        GridView2.DeleteSelectedRows()
-                        Tabla.AcceptChanges()
                     End If
 
                     'Checando la lista de 2do Producto
@@ -195,7 +197,7 @@ Partial Public Class VentaRapidaRetail
                     ' list leaves the remaining indexes unchanged. The copy and the original keep
                     ' the same row order.
                     For i As Integer = TBCopy.Rows.Count - 1 To 0 Step -1
-                        If TBCopy.Rows(i).Item("CODIGO_PRODUCTO") = GridView2.GetFocusedRowCellValue("codigo_padre") Then
+                        If TBCopy.Rows(i).Item("CODIGO_PRODUCTO") = codigoPadreEliminado Then
                             TBDscto2doProductoLista.Rows.RemoveAt(i)
                         End If
                     Next
@@ -204,7 +206,7 @@ Partial Public Class VentaRapidaRetail
                         btn2doProducto.Visible = False
                         TBDscto2doProductoLista.Clear()
                     End If
-                    AlertControl1.Show(Me, "Eliminado", "Se elimino el Producto: " & GridView2.GetFocusedRowCellValue("producto"), "ok", My.Resources.ok)
+                    AlertControl1.Show(Me, "Eliminado", "Se elimino el Producto: " & productoEliminado, "ok", My.Resources.ok)
                 End If
             End If
 

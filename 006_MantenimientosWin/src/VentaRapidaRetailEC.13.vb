@@ -209,14 +209,13 @@ Partial Public Class VentaRapidaRetailEC
                                 tp.Delete()
                             Next
 
-                            GridView2.DeleteSelectedRows()
                             Tabla.AcceptChanges()
 
+                        Else
+                            ' For an unlinked row, this is the call that removes the focused row.
+                            GridView2.DeleteSelectedRows()
+                            Tabla.AcceptChanges()
                         End If
-
-                        ' For an unlinked row, this is the call that removes the focused row.
-                        GridView2.DeleteSelectedRows()
-                        Tabla.AcceptChanges()
                     End If
 
                     '' reemplazo despues de eliminar dscto a 2do producto
