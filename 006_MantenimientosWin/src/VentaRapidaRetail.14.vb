@@ -13,11 +13,12 @@ Partial Public Class VentaRapidaRetail
     Inherits DevExpress.XtraEditors.XtraForm
 
     Sub Imprimir_Ticket_Gift_Card_Aplicar(Imprimir As Boolean)
+        Dim Archivo As IO.StreamWriter = Nothing
         Try
             Dim TamanioPapelTermico As Integer = 40
             Randomize()
             Dim FilenameTmp As String = ConfigurationManager.AppSettings("ruta_impresion_pos") + CStr(Rnd()) + ".txt"
-            Dim Archivo As IO.StreamWriter = File.CreateText(FilenameTmp)
+            Archivo = File.CreateText(FilenameTmp)
 
             For Each Fila As DataRow In Tabla_FPV.Rows
                 If Fila("codigo_forma_pagoventa") = ConfigurationManager.AppSettings("codigo_gift_card_pos") And Fila("gift_diferencia") > 0.0 Then
@@ -75,16 +76,18 @@ Partial Public Class VentaRapidaRetail
             End If
 
         Catch ex As Exception
+            If Archivo IsNot Nothing Then Archivo.Dispose()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 
     Sub Imprimir_Ticket_Nota_Credito_Aplicar(Imprimir As Boolean)
+        Dim Archivo As IO.StreamWriter = Nothing
         Try
             Dim TamanioPapelTermico As Integer = 40
             Randomize()
             Dim FilenameTmp As String = ConfigurationManager.AppSettings("ruta_impresion_pos") + CStr(Rnd()) + ".txt"
-            Dim Archivo As IO.StreamWriter = File.CreateText(FilenameTmp)
+            Archivo = File.CreateText(FilenameTmp)
 
             For Each Fila As DataRow In Tabla_FPV.Rows
                 If Fila("codigo_forma_pagoventa") = "004" And Fila("nc_diferencia") > 0.0 Then
@@ -142,16 +145,18 @@ Partial Public Class VentaRapidaRetail
             End If
 
         Catch ex As Exception
+            If Archivo IsNot Nothing Then Archivo.Dispose()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
 
     Sub Imprimir_Ticket_Regalo(NroDoc As Integer, Imprimir As Boolean)
+        Dim Archivo As IO.StreamWriter = Nothing
         Try
             Dim TamanioPapelTermico As Integer = 40
             Randomize()
             Dim FilenameTmp As String = ConfigurationManager.AppSettings("ruta_impresion_pos") + CStr(Rnd()) + ".txt"
-            Dim Archivo As IO.StreamWriter = File.CreateText(FilenameTmp)
+            Archivo = File.CreateText(FilenameTmp)
 
             For Each Fila As DataRow In Tabla.Rows
                 If Fila("cantidad_regalo") > 0 Then
@@ -272,6 +277,7 @@ Partial Public Class VentaRapidaRetail
             End If
 
         Catch ex As Exception
+            If Archivo IsNot Nothing Then Archivo.Dispose()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub

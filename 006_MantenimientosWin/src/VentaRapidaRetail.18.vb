@@ -264,6 +264,7 @@ Partial Public Class VentaRapidaRetail
         Const TAMANO_LINEA = 40
         Dim lineas As Integer
 
+        Dim archivo As System.IO.StreamWriter = Nothing
         Try
 
 
@@ -272,7 +273,6 @@ Partial Public Class VentaRapidaRetail
             Dim NombreArchivo As String = "D" & NroDoc.Substring(7) & "01.txt"
 
 
-            Dim archivo As System.IO.StreamWriter
             ' The file name is appended to the setting as is, so the configured folder must end
             ' with a path separator.
             archivo = System.IO.File.CreateText(ConfigurationManager.AppSettings("ruta_impresion_fiscal_pos") & NombreArchivo)
@@ -452,6 +452,7 @@ Partial Public Class VentaRapidaRetail
             archivo.Close()
 
         Catch ex As Exception
+            If archivo IsNot Nothing Then archivo.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub

@@ -11,6 +11,7 @@ Partial Public Class VentaRapidaRetail
     Public Sub Separacion_Imprimir_Ticket(ByVal NroDoc As Integer,
                                           ByVal Imprimir As Boolean)
 
+        Dim sw As IO.StreamWriter = Nothing
         Try
             Dim rowCopy As DataRow
             Dim Size_Impresion As Integer = 40
@@ -23,7 +24,7 @@ Partial Public Class VentaRapidaRetail
             Dim NameFile As String = ConfigurationManager.AppSettings("ruta_impresion_pos") &
                                      Rnd() & ".txt"
 
-            Dim sw As IO.StreamWriter = IO.File.CreateText(NameFile)
+            sw = IO.File.CreateText(NameFile)
 
             Dim Filas_AFC = Tabla_FPV.Select("codigo_forma_pagoventa='001'")
 
@@ -221,6 +222,7 @@ Partial Public Class VentaRapidaRetail
             End If
 
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             AlertControl1.Show(Me, "Error",
                         "Comuniquese con el Departamento de Soporte Tecnico del Sistema",
                         ex.Message,

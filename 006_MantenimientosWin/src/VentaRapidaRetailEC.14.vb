@@ -24,6 +24,7 @@ Partial Public Class VentaRapidaRetailEC
     ''' still created and, in electronic mode, still sent to print.
     ''' </summary>
     Public Sub Imprimir_Ticket_Gift_Card_Aplicar(ByVal Imprimir As Boolean)
+        Dim objwriter As System.IO.StreamWriter = Nothing
         Try
 
             Dim Ancho_Ticket As Integer = 40
@@ -33,7 +34,7 @@ Partial Public Class VentaRapidaRetailEC
             ' with a path separator. CreateText overwrites any file that already has the same
             ' name.
             Dim nombre_archivo As String = Configuration.ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim objwriter As System.IO.StreamWriter = System.IO.File.CreateText(nombre_archivo)
+            objwriter = System.IO.File.CreateText(nombre_archivo)
 
 
                 For Each dr As DataRow In Tabla_FPV.Rows
@@ -117,6 +118,7 @@ Partial Public Class VentaRapidaRetailEC
             End If
 
         Catch ex As Exception
+            If objwriter IsNot Nothing Then objwriter.Close()
             ' Any failure while writing or printing ends up here and is shown as an alert, not
             ' thrown to the caller.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
@@ -128,12 +130,13 @@ Partial Public Class VentaRapidaRetailEC
     ''' nc_diferencia.
     ''' </summary>
     Public Sub Imprimir_Ticket_Nota_Credito_Aplicar(ByVal Imprimir As Boolean)
+        Dim objwriter As System.IO.StreamWriter = Nothing
         Try
 
             Dim Ancho_Ticket As Integer = 40
             Randomize()
             Dim nombre_archivo As String = Configuration.ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim objwriter As System.IO.StreamWriter = System.IO.File.CreateText(nombre_archivo)
+            objwriter = System.IO.File.CreateText(nombre_archivo)
 
 
             For Each dr As DataRow In Tabla_FPV.Rows
@@ -204,6 +207,7 @@ Partial Public Class VentaRapidaRetailEC
             End If
 
         Catch ex As Exception
+            If objwriter IsNot Nothing Then objwriter.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
@@ -213,12 +217,13 @@ Partial Public Class VentaRapidaRetailEC
     ''' three identical tickets. NroDoc is only used for the "001" and "002" document codes.
     ''' </summary>
     Public Sub Imprimir_Ticket_Regalo(ByVal NroDoc As Integer, ByVal Imprimir As Boolean)
+        Dim objwriter As System.IO.StreamWriter = Nothing
         Try
 
             Dim Ancho_Ticket As Integer = 40
             Randomize()
             Dim nombre_archivo As String = Configuration.ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim objwriter As System.IO.StreamWriter = System.IO.File.CreateText(nombre_archivo)
+            objwriter = System.IO.File.CreateText(nombre_archivo)
 
             For Each dr As DataRow In Tabla.Rows
 
@@ -374,6 +379,7 @@ Partial Public Class VentaRapidaRetailEC
             End If
 
         Catch ex As Exception
+            If objwriter IsNot Nothing Then objwriter.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub

@@ -211,6 +211,7 @@ Partial Public Class VentaRapidaRetailEC
     ''' payments, closing lines and finally "&lt;Fin&gt;".
     ''' </summary>
     Public Sub Imprimir_Fiscal(ByVal NroDoc As String)
+        Dim sw As StreamWriter = Nothing
         Try
             Dim NumeroControl As Integer = 40
             ' The file name is "D", then NroDoc from its eighth character on, then "01.txt". For
@@ -220,7 +221,7 @@ Partial Public Class VentaRapidaRetailEC
 
             ' File.CreateText overwrites an existing ticket with the same name. The setting is
             ' joined to the name without a separator, so it must end with one.
-            Dim sw As StreamWriter = File.CreateText(ConfigurationManager.AppSettings("ruta_impresion_fiscal_pos") & aux_nro_ticket)
+            sw = File.CreateText(ConfigurationManager.AppSettings("ruta_impresion_fiscal_pos") & aux_nro_ticket)
 
             ' Escribe encabezados (solo 10 lineas)
             sw.WriteLine("[BOLETA DE VENTA]")
@@ -376,6 +377,7 @@ Partial Public Class VentaRapidaRetailEC
             sw.Close()
 
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub

@@ -16,13 +16,14 @@ Partial Public Class VentaRapidaRetailEC
     Inherits DevExpress.XtraEditors.XtraForm
 
     Sub Separacion_Imprimir_Ticket(ByVal NroDoc As Integer, ByVal Imprimir As Boolean)
+        Dim impresora As StreamWriter = Nothing
         Try
             Dim Longitud_Linea As Integer = 40
             Randomize()
             ' The path setting is concatenated directly, so it must end with a folder separator.
             ' The name is the Rnd() fraction, e.g. "0.7055475.txt".
             Dim nombre_archivo As String = ConfigurationManager.AppSettings("ruta_impresion_pos") + CStr(Rnd()) + ".txt"
-            Dim impresora As StreamWriter = File.CreateText(nombre_archivo)
+            impresora = File.CreateText(nombre_archivo)
             Dim Filas() As DataRow = Tabla_FPV.Select("codigo_forma_pagoventa='001'")
             Dim Flag_Efectivo As Boolean = Filas.Length > 0
             Dim Importe_Entrega As Decimal
@@ -140,6 +141,7 @@ Partial Public Class VentaRapidaRetailEC
                 Thread.Sleep(3000)
             End If
         Catch ex As Exception
+            If impresora IsNot Nothing Then impresora.Close()
             ' Errors are shown and not rethrown, so the caller cannot tell that the ticket failed.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try

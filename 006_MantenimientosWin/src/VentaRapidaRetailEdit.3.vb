@@ -367,10 +367,10 @@ Partial Public Class VentaRapidaRetailEdit
     ''' a file.
     ''' </summary>
     Public Sub ImprimirTicketAnulado(ByVal NroDoc As String, Imprimir As Boolean)
+        Dim file As System.IO.StreamWriter = Nothing
         Try
             Dim columns = 40
 
-            Dim file As System.IO.StreamWriter
             Randomize()
             ' The file name is the folder setting followed by the Rnd() value. For example, a
             ' folder "C:\tk\" gives "C:\tk\0.7055475.txt". Randomize reseeds from the system timer
@@ -445,6 +445,7 @@ Partial Public Class VentaRapidaRetailEdit
 
 
         Catch ex As Exception
+            If file IsNot Nothing Then file.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub

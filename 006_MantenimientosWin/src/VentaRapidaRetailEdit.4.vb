@@ -14,6 +14,7 @@ Partial Public Class VentaRapidaRetailEdit
     ''' </summary>
     Public Sub Imprimir_Ticket_Gift_Card_Aplicar(ByVal Imprimir As Boolean)
 
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             Dim ItemXPagina As Integer
 
@@ -24,7 +25,6 @@ Partial Public Class VentaRapidaRetailEdit
             ' 0.7055475 & ".txt" gives "C:\pos\0.7055475.txt", so the setting must end with a path
             ' separator or it becomes a file-name prefix.
             Dim pr_ruta_impresion_pos As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim sw As System.IO.StreamWriter
             sw = File.CreateText(pr_ruta_impresion_pos)
 
             For Each row As DataRow In Tabla_FPV.Rows
@@ -94,6 +94,7 @@ Partial Public Class VentaRapidaRetailEdit
 
 
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             ' Every failure, including a missing setting or a file that cannot be created, ends
             ' here as an alert, so the caller is never told the slip was not printed.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
@@ -104,6 +105,7 @@ Partial Public Class VentaRapidaRetailEdit
 
     Public Sub Imprimir_Ticket_Nota_Credito_Aplicar(ByVal Imprimir As Boolean)
 
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             Dim ItemXPagina As Integer
 
@@ -111,7 +113,6 @@ Partial Public Class VentaRapidaRetailEdit
 
             Randomize()
             Dim pr_ruta_impresion_pos As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim sw As System.IO.StreamWriter
             sw = File.CreateText(pr_ruta_impresion_pos)
 
             For Each row As DataRow In Tabla_FPV.Rows
@@ -167,6 +168,7 @@ Partial Public Class VentaRapidaRetailEdit
 
 
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
 
@@ -181,12 +183,12 @@ Partial Public Class VentaRapidaRetailEdit
         Dim ItemXPagina As Integer
 
 
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             ItemXPagina = 40
 
             Randomize()
             Dim pr_ruta_impresion_pos As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim sw As System.IO.StreamWriter
             sw = File.CreateText(pr_ruta_impresion_pos)
 
             For Each row As DataRow In Tabla.Rows
@@ -294,6 +296,7 @@ Partial Public Class VentaRapidaRetailEdit
 
 
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
 

@@ -264,6 +264,7 @@ Partial Public Class VentaRapidaRetailEditLocal
     ''' shown as an alert, not rethrown.
     ''' </summary>
     Sub ImprimirTicketAnulado(ByVal NroDoc As String, ByVal Imprimir As Boolean)
+        Dim objWriText As IO.StreamWriter = Nothing
         Try
             Dim C_ancho = 40
             Randomize()
@@ -271,7 +272,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             ' one. The name comes from Rnd after Randomize, and this method never deletes the
             ' file.
             Dim RutaFile As String = (CStr(ConfigurationManager.AppSettings("ruta_impresion_pos")) + (CStr(Rnd()) + ".txt"))
-            Dim objWriText As IO.StreamWriter = IO.File.CreateText(RutaFile)
+            objWriText = IO.File.CreateText(RutaFile)
             ' IsFacElectronica must exist. Equals on a missing key throws, which ends in the alert
             ' below with nothing printed.
             If (ConfigurationManager.AppSettings("IsFacElectronica").Equals("1")) Then
@@ -326,6 +327,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             End If
 
         Catch ex As Exception
+            If objWriText IsNot Nothing Then objWriText.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
@@ -335,11 +337,12 @@ Partial Public Class VentaRapidaRetailEditLocal
     ''' gift_diferencia.
     ''' </summary>
     Sub Imprimir_Ticket_Gift_Card_Aplicar(ByVal Imprimir As Boolean)
+        Dim objWriText As IO.StreamWriter = Nothing
         Try
             Dim C_ancho = 40
             Randomize()
             Dim RutaFile As String = (CStr(ConfigurationManager.AppSettings("ruta_impresion_pos")) + (CStr(Rnd()) + ".txt"))
-            Dim objWriText As IO.StreamWriter = IO.File.CreateText(RutaFile)
+            objWriText = IO.File.CreateText(RutaFile)
             ' One file holds a block per qualifying gift-card row, each ending in its own feed and
             ' cut. The caller only calls this when at least one row qualifies, so the file is
             ' never sent empty from there.
@@ -398,6 +401,7 @@ Partial Public Class VentaRapidaRetailEditLocal
                 End If
             End If
         Catch ex As Exception
+            If objWriText IsNot Nothing Then objWriText.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub

@@ -16,6 +16,7 @@ Partial Public Class VentaRapidaRetailEditLocal
     ''' file is still sent to the printer.
     ''' </summary>
     Public Sub Imprimir_Ticket_Nota_Credito_Aplicar(ByVal Imprimir As Boolean)
+        Dim wt As StreamWriter = Nothing
         Try
             Dim CANTIDAD_ESPACIOS As Integer = 40
             Randomize()
@@ -24,7 +25,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             ' a path separator. Rnd() gives a value in [0,1), for example "0.7055475", which
             ' yields "<path>0.7055475.txt".
             Dim strNombreArchivo As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim wt As StreamWriter = File.CreateText(strNombreArchivo)
+            wt = File.CreateText(strNombreArchivo)
 
             For Each dRow As DataRow In Tabla_FPV.Rows
                 ' VB "And" does not short-circuit, so every row needs both columns even when the
@@ -96,6 +97,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             End If
 
         Catch ex As Exception
+            If wt IsNot Nothing Then wt.Close()
             ' Errors are not rethrown; the user only sees this alert.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
@@ -106,12 +108,13 @@ Partial Public Class VentaRapidaRetailEditLocal
     ''' quantity 1.00. BE must already hold the sale's document code and date.
     ''' </summary>
     Public Sub Imprimir_Ticket_Regalo(ByVal NroDoc As String, ByVal Imprimir As Boolean)
+        Dim wt As StreamWriter = Nothing
         Try
             Dim CANTIDAD_ESPACIOS As Integer = 40
             Randomize()
 
             Dim strNombreArchivo As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim wt As StreamWriter = File.CreateText(strNombreArchivo)
+            wt = File.CreateText(strNombreArchivo)
 
             For Each dRow As DataRow In Tabla.Rows
                 If dRow.Item("cantidad_regalo") > 0 Then
@@ -232,6 +235,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             End If
 
         Catch ex As Exception
+            If wt IsNot Nothing Then wt.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
