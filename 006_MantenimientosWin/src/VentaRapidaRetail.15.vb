@@ -11,6 +11,7 @@ Partial Public Class VentaRapidaRetail
     Public Sub Imprimir_Ticket_Recaudacion(ByVal ticket_recaudacion As Integer)
 
 
+        Dim fs As StreamWriter = Nothing
         Try
             Dim coniva As String
             Dim number As Integer
@@ -73,7 +74,6 @@ Partial Public Class VentaRapidaRetail
             ' Seeds Rnd so each run gets a different file name suffix, such as "0.7055475".
             Randomize()
             Dim ruta As String
-            Dim fs As StreamWriter
             If ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") Then
                 ruta = ConfigurationManager.AppSettings("TXT") & Rnd() & ".txt"
                 ' This opens in append mode with UTF-16 text, so a repeated name appends to
@@ -188,6 +188,7 @@ Partial Public Class VentaRapidaRetail
             impr.ImprimirTicket(ruta, BETicketRecaudacion.EAN, 1)
 
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
 

@@ -8,6 +8,7 @@ Partial Public Class VentaRapidaRetailEC
     Inherits DevExpress.XtraEditors.XtraForm
 
     Public Sub Imprimir_Ticket_Recaudacion(ByVal ticket_recaudacion As Integer)
+        Dim sw As StreamWriter = Nothing
         Try
             Dim Imp As New SPM.ImprimirTicket
             Dim total_descuento As Decimal = 0
@@ -61,7 +62,6 @@ Partial Public Class VentaRapidaRetailEC
             ' Seeds Rnd from the system timer. The file name is the configured prefix plus a
             ' fraction in [0, 1), e.g. prefix & "0.7055475" & ".txt".
             Randomize()
-            Dim sw As StreamWriter
             Dim nomarchivo As String
             If ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") Then
                 nomarchivo = ConfigurationManager.AppSettings("TXT") & Rnd() & ".txt"
@@ -204,6 +204,7 @@ Partial Public Class VentaRapidaRetailEC
             ImpTick.ImprimirTicket(nomarchivo, BETicketRecaudacion.EAN, 1, 0)
 
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub
