@@ -13,6 +13,7 @@ Partial Public Class VentaRapidaRetail
 
     Public Sub Imprimir_Ticket(NroDoc As String, Imprimir As Boolean)
 
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
 
             Dim oImprimirTicket As New ImprimirTicket
@@ -100,7 +101,6 @@ Partial Public Class VentaRapidaRetail
             Randomize()
 
             Dim archivoCarga As String
-            Dim sw As System.IO.StreamWriter
 
             If ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") Then
                 archivoCarga = ConfigurationManager.AppSettings.Item("TXT") & CStr(Rnd()) & ".txt" 'Formato Ticket
@@ -132,8 +132,8 @@ Partial Public Class VentaRapidaRetail
             sw.WriteLine(Definiciones.Centrar_Impresion("ANEXO : " & ConfigurationManager.AppSettings.Item("codigo_anexo"), _cc))
             sw.WriteLine(Definiciones.Centrar_Impresion(ConfigurationManager.AppSettings.Item("razon_social_pos"), _cc)) 'nombre_empresa_pos
             sw.WriteLine(Definiciones.Centrar_Impresion("RUC : " & ConfigurationManager.AppSettings.Item("ruc_pos"), _cc)) 'ruc_pos
-            sw.WriteLine(Definiciones.Centrar_Impresion(ConfigurationManager.AppSettings.Item("direccion_empresa").Substring(0, 34), _cc)) 'direccion_empresa PRINCIPAL
-            sw.WriteLine(Definiciones.Centrar_Impresion(ConfigurationManager.AppSettings.Item("direccion_empresa").Substring(35, 34), _cc)) 'direccion_empresa PRINCIPAL
+            sw.WriteLine(Definiciones.Centrar_Impresion(Mid(ConfigurationManager.AppSettings.Item("direccion_empresa"), 1, 34), _cc)) 'direccion_empresa PRINCIPAL
+            sw.WriteLine(Definiciones.Centrar_Impresion(Mid(ConfigurationManager.AppSettings.Item("direccion_empresa"), 36, 34), _cc)) 'direccion_empresa PRINCIPAL
 
             sw.WriteLine(Definiciones.Centrar_Impresion("-- LOCAL --", _cc))
             sw.WriteLine(Definiciones.Centrar_Impresion(ConfigurationManager.AppSettings.Item("direccion_pos"), _cc)) 'direccion_pos
@@ -598,6 +598,7 @@ Partial Public Class VentaRapidaRetail
 
                     If System.IO.File.Exists(fileSoLQR) Then
                         imagen = Image.FromFile(fileSoLQR)
+                        imagen.Dispose()
                     Else
                         oImprimirTicket.getSetImage(BE.Idtransaccion, fileSoLQR, General.Conexion)
 
@@ -611,6 +612,8 @@ Partial Public Class VentaRapidaRetail
 
         Catch ex As Exception
             Me.AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+        Finally
+            If sw IsNot Nothing Then sw.Dispose()
         End Try
 
     End Sub

@@ -31,6 +31,7 @@ Partial Public Class VentaRapidaRetailEC
         Dim espaciosUsuario As Integer
         Dim import_doc As Integer
         Dim doc As String
+        Dim archivo As StreamWriter = Nothing
         Try
             Dim printer As New SPM.ImprimirTicket
             Dim totalAhorro As Decimal = 0
@@ -120,7 +121,6 @@ Partial Public Class VentaRapidaRetailEC
             ' Seeds Rnd from the system timer so the file names below differ between runs.
             Randomize()
 
-            Dim archivo As StreamWriter
             Dim TotalCant As Integer
             Dim precio_descuento As Decimal
             Dim precio_lista As Decimal
@@ -168,11 +168,10 @@ Partial Public Class VentaRapidaRetailEC
             archivo.WriteLine(Centrar_Impresion(ConfigurationManager.AppSettings("razon_social_pos"), Cortedescripcion))
             archivo.WriteLine(Centrar_Impresion("RUC : " + ConfigurationManager.AppSettings("ruc_pos"), Cortedescripcion))
 
-            ' direccion_empresa must be at least 69 characters long. It is cut into characters
-            ' 0-33 and 35-68, and character 34 is dropped as the break between the two lines. A
-            ' shorter value raises an exception that ends the receipt in the Catch.
-            archivo.WriteLine(Centrar_Impresion(ConfigurationManager.AppSettings("direccion_empresa").Substring(0, 34), Cortedescripcion))
-            archivo.WriteLine(Centrar_Impresion(ConfigurationManager.AppSettings("direccion_empresa").Substring(35, 34), Cortedescripcion))
+            ' direccion_empresa is cut into characters 0-33 and 35-68, and character 34 is dropped
+            ' as the break between the two lines. A shorter value prints the part it has.
+            archivo.WriteLine(Centrar_Impresion(Mid(ConfigurationManager.AppSettings("direccion_empresa"), 1, 34), Cortedescripcion))
+            archivo.WriteLine(Centrar_Impresion(Mid(ConfigurationManager.AppSettings("direccion_empresa"), 36, 34), Cortedescripcion))
             archivo.WriteLine(Centrar_Impresion("-- LOCAL --", Cortedescripcion))
             archivo.WriteLine(Centrar_Impresion(ConfigurationManager.AppSettings("direccion_pos"), Cortedescripcion))
             archivo.WriteLine(Centrar_Impresion(ConfigurationManager.AppSettings("direccion_pos2"), Cortedescripcion))
@@ -803,6 +802,7 @@ Partial Public Class VentaRapidaRetailEC
                     LiberarMemoria.Liberar()
                     If File.Exists(Urlbitmap) Then
                         imagen_doc = Image.FromFile(Urlbitmap)
+                        imagen_doc.Dispose()
                         LiberarMemoria.Liberar()
                     Else
                         printer.getSetImage(DirectCast(BE, Venta).Idtransaccion, Urlbitmap, General.Conexion)
@@ -815,6 +815,7 @@ Partial Public Class VentaRapidaRetailEC
             End If
 
         Catch ex As Exception
+            If archivo IsNot Nothing Then archivo.Close()
             ' Any exception stops the receipt at the step that raised it and reaches the user only
             ' as an alert. Nothing already written or assigned is undone.
             Me.AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)

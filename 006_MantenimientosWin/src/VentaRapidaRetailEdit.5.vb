@@ -37,6 +37,7 @@ Partial Public Class VentaRapidaRetailEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
     Public Sub Imprimir_Ticket_FT_BV(ByVal NroDoc As String, ByVal Imprimir As Boolean)
+        Dim FILE_NAME As StreamWriter = Nothing
         Try
             Dim Cabecera As String = String.Empty
             Dim ImpTicket As New SPM.ImprimirTicket
@@ -52,7 +53,6 @@ Partial Public Class VentaRapidaRetailEdit
             Dim _longitud_numeros_ As Integer
             Dim _longitud_fecha As Integer
             Dim _id As String
-            Dim FILE_NAME As StreamWriter
 
             If ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") And Imprimir Then
                 If ConfigurationManager.AppSettings("idempresa") = 4 Then
@@ -152,8 +152,8 @@ Partial Public Class VentaRapidaRetailEdit
             FILE_NAME.WriteLine(Centrar_Impresion(ConfigurationManager.AppSettings("razon_social_pos"), _caracteres))
             FILE_NAME.WriteLine(Centrar_Impresion("RUC : " & ConfigurationManager.AppSettings("ruc_pos"), _caracteres))
 
-            FILE_NAME.WriteLine(Centrar_Impresion(ConfigurationManager.AppSettings("direccion_empresa").Substring(0, 34), _caracteres))
-            FILE_NAME.WriteLine(Centrar_Impresion(ConfigurationManager.AppSettings("direccion_empresa").Substring(35, 34), _caracteres))
+            FILE_NAME.WriteLine(Centrar_Impresion(Mid(ConfigurationManager.AppSettings("direccion_empresa"), 1, 34), _caracteres))
+            FILE_NAME.WriteLine(Centrar_Impresion(Mid(ConfigurationManager.AppSettings("direccion_empresa"), 36, 34), _caracteres))
 
 
             FILE_NAME.WriteLine(Centrar_Impresion("-- LOCAL --", _caracteres))
@@ -556,6 +556,7 @@ Partial Public Class VentaRapidaRetailEdit
 
                     If System.IO.File.Exists(ficheroImagen) Then
                         imagen = System.Drawing.Image.FromFile(ficheroImagen)
+                        imagen.Dispose()
                     Else
                         ImpTicket.getSetImage(BE.Idtransaccion, ficheroImagen, TelviZo.BusinessEntities.General.Conexion)
                     End If
@@ -567,6 +568,7 @@ Partial Public Class VentaRapidaRetailEdit
             End If
 
         Catch ex As Exception
+            If FILE_NAME IsNot Nothing Then FILE_NAME.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
 

@@ -23,6 +23,7 @@ Partial Public Class VentaRapidaRetailEditLocal
     ''' IsFacElectronica. Any exception ends in the alert at the bottom.
     ''' </summary>
     Public Sub Imprimir_Ticket_FT_BV(ByVal NroDoc As String, ByVal Imprimir As Boolean)
+        Dim arch As StreamWriter = Nothing
         Try
             Dim NumeroDocumento As String = String.Empty
             Dim im As New ImprimirTicket
@@ -109,7 +110,6 @@ Partial Public Class VentaRapidaRetailEditLocal
                 altoCantLC = 24
             End If
 
-            Dim arch As StreamWriter
 
             ' File name is the folder setting plus the Rnd value, so TXT and ruta_impresion_pos
             ' must end in a separator or prefix. On a repeated name the electronic path appends to
@@ -660,6 +660,7 @@ Partial Public Class VentaRapidaRetailEditLocal
 
                     If File.Exists(rutaTemporal) Then
                         imagenTicket = System.Drawing.Image.FromFile(rutaTemporal)
+                        imagenTicket.Dispose()
                     Else
                         ''No La Encuentra
                         im.getSetImage(BE.Idtransaccion, rutaTemporal, Conexion)
@@ -672,6 +673,7 @@ Partial Public Class VentaRapidaRetailEditLocal
 
             End If
         Catch e As Exception
+            If arch IsNot Nothing Then arch.Close()
             ' Errors are not rethrown. The file may be left partly written and nothing is printed
             ' after the failing step.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", e.Message, My.Resources.problema)
