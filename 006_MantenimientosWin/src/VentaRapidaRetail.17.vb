@@ -25,6 +25,7 @@ Partial Public Class VentaRapidaRetail
     ''' file is then sent to the print port.
     ''' </summary>
     Public Sub Imprimir_Ticket_Electronico(ByVal NroDoc As String, ByVal Imprimir As Boolean)
+        Dim strm As StreamWriter = Nothing
         Try
             Dim textDocument As String = ""
             Dim d_Cant_max, d_Desc_max, d_Tot_max, d_pre_max, d_pro_max As Integer
@@ -77,7 +78,6 @@ Partial Public Class VentaRapidaRetail
                 Next
             End If
 
-            Dim strm As StreamWriter
             Randomize()
             ' Rnd gives each run a distinct-looking file name under the configured folder. The
             ' writer opens in append mode, so a name that already exists gets more text added to
@@ -95,6 +95,7 @@ Partial Public Class VentaRapidaRetail
             End If
 
 
+            strm.WriteLine(Centrar_Impresion(System.Configuration.ConfigurationManager.AppSettings("nombre_tienda_pos"), tamTotal))
             prt.TextoCentro(System.Configuration.ConfigurationManager.AppSettings("nombre_tienda_pos"))
             strm.WriteLine(Centrar_Impresion(System.Configuration.ConfigurationManager.AppSettings("razon_social_pos"), tamTotal))
 
@@ -220,7 +221,7 @@ Partial Public Class VentaRapidaRetail
             ' discount lines. The file and the printer compute these amounts separately from the
             ' BE fields.
             If BE.Codigo_Documento = "001" Or BE.Codigo_Documento = "067" Or BE.Codigo_Documento = System.Configuration.ConfigurationManager.AppSettings("doc_ticket_factura") Then
-                strm.WriteLine(("Sub Total " & System.Configuration.ConfigurationManager.AppSettings("moneda_mn")).PadLeft(d_pro_max) & "  " & Format(BE.Importe_SubTotal - Imp_Adelantado - BE.Importe_InAfecto, "n").PadLeft(tamColDescuentos))
+                strm.WriteLine(("Sub Total " & System.Configuration.ConfigurationManager.AppSettings("moneda_mn")).PadLeft(d_pro_max) & "  " & Format(BE.Importe_SubTotal - Imp_Adelantado + BE.Importe_Descuento - BE.Importe_InAfecto, "n").PadLeft(tamColDescuentos))
                 prt.AgregaTotales(("SUB TOTAL " & System.Configuration.ConfigurationManager.AppSettings("moneda_mn")).PadLeft(d_pro_max), (BE.Importe_SubTotal - Imp_Adelantado + BE.Importe_Descuento - BE.Importe_InAfecto))
                 ' The label shows the configured igv rate with no decimals, so 18 prints as "18".
                 ' The amount uses BE.Porc_impuesto. For example, (100.00 - 0) * 18 / 100 = 18.00.
@@ -518,11 +519,11 @@ Partial Public Class VentaRapidaRetail
                     strm.WriteLine(("Cliente: " & Aux_Desc).PadRight(tamTotal))
                     prt.TextoIzquierda(("Cliente: " & Aux_Desc).PadRight(tamTotal))
                 End If
-                If BE.Codigo_Documento = "001" Then
+                If BE.Codigo_Documento = "001" Or BE.Codigo_Documento = "067" Then
                     strm.WriteLine(("    RUC: " & Aux_Identidad).PadRight(tamTotal))
                     prt.TextoIzquierda(("    RUC: " & Aux_Identidad).PadRight(tamTotal))
                 Else
-                    If BE.Codigo_Documento = "002" Then
+                    If BE.Codigo_Documento = "002" Or BE.Codigo_Documento = "068" Then
                         If CDbl(S_Total) > CDbl(System.Configuration.ConfigurationManager.AppSettings("importe_doc_obligatorio_pos")) Then
                             strm.WriteLine(("    DNI: " & Aux_Identidad).PadRight(tamTotal))
                             prt.TextoIzquierda(("    DNI: " & Aux_Identidad).PadRight(tamTotal))
@@ -625,6 +626,9 @@ Partial Public Class VentaRapidaRetail
         Catch ex As Exception
             ' Any failure ends the ticket at that point. The user sees the support message, with
             ' the exception text as detail.
+            If strm IsNot Nothing Then
+                strm.Close()
+            End If
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
     End Sub

@@ -14,6 +14,7 @@ Partial Public Class VentaRapidaRetailEC
     ''' reported through AlertControl1.
     ''' </summary>
     Public Sub Imprimir_Ticket_Electronico(ByVal NroDoc As String, ByVal Imprimir As Boolean)
+        Dim Escritor As StreamWriter = Nothing
         Try
 
 
@@ -77,7 +78,7 @@ Partial Public Class VentaRapidaRetailEC
             ' ruta_impresion_pos must end in a path separator to name a folder. The writer appends
             ' if that name already exists, and it writes UTF-16 text.
             Dim rutaticket As String = System.Configuration.ConfigurationManager.AppSettings("ruta_impresion_pos") + CStr(Rnd()) + ".txt"
-            Dim Escritor As New StreamWriter(rutaticket, True, System.Text.Encoding.Unicode)
+            Escritor = New StreamWriter(rutaticket, True, System.Text.Encoding.Unicode)
 
 
             ' The cash drawer opens only when a payment row with code 001 exists.
@@ -85,8 +86,7 @@ Partial Public Class VentaRapidaRetailEC
                 Ticket.AbreCajon()
             End If
 
-            ' The store name goes only to the printer. The text file header starts with
-            ' razon_social_pos.
+            Escritor.WriteLine(Definiciones.Centrar_Impresion(Configuration.ConfigurationManager.AppSettings("nombre_tienda_pos"), separacion_impresion))
             Ticket.TextoCentro(System.Configuration.ConfigurationManager.AppSettings("nombre_tienda_pos"))
             Escritor.WriteLine(Definiciones.Centrar_Impresion(Configuration.ConfigurationManager.AppSettings("razon_social_pos"), separacion_impresion))
             Ticket.TextoCentro(System.Configuration.ConfigurationManager.AppSettings("razon_social_pos"))
@@ -218,12 +218,11 @@ Partial Public Class VentaRapidaRetailEC
 
             Escritor.WriteLine(StrDup(8, "=").PadLeft(separacion_impresion))
             Ticket.LineasTotales()
-            ' Factura-type documents get a subtotal, IGV and total breakdown. The file and the
-            ' printer get different amounts here. The printer's SUB TOTAL adds Importe_Descuento
-            ' back in. The file's "Importe" includes the discount, while the printer's TOTAL does
-            ' not.
+            ' Factura-type documents get a subtotal, IGV and total breakdown. Both SUB TOTALs add
+            ' Importe_Descuento back in. The file's "Importe" includes the discount, while the
+            ' printer's TOTAL does not.
             If BE.Codigo_Documento = "001" Or BE.Codigo_Documento = "067" Or BE.Codigo_Documento = System.Configuration.ConfigurationManager.AppSettings("doc_ticket_factura") Then
-                Escritor.WriteLine(("Sub Total " + System.Configuration.ConfigurationManager.AppSettings("moneda_mn")).PadLeft(posicion7) + "  " + Format(BE.Importe_SubTotal - Imp_Adelantado, "n").PadLeft(posicion6))
+                Escritor.WriteLine(("Sub Total " + System.Configuration.ConfigurationManager.AppSettings("moneda_mn")).PadLeft(posicion7) + "  " + Format(BE.Importe_SubTotal - Imp_Adelantado + BE.Importe_Descuento, "n").PadLeft(posicion6))
                 Ticket.AgregaTotales(("SUB TOTAL " + System.Configuration.ConfigurationManager.AppSettings("moneda_mn")).PadLeft(posicion7), CDbl(((BE.Importe_SubTotal - Imp_Adelantado) + BE.Importe_Descuento)))
                 ' The percent in the label comes from the igv setting, formatted with no decimals
                 ' ("18" prints as "IGV (18%)"). The file amount is computed from BE.Porc_impuesto,
@@ -526,12 +525,10 @@ Partial Public Class VentaRapidaRetailEC
                     Escritor.WriteLine(("Cliente: " + Aux_Desc).PadRight(separacion_impresion))
                     Ticket.TextoIzquierda(("Cliente: " + Aux_Desc).PadRight(separacion_impresion))
                 End If
-                ' Only 001 and 002 are matched directly here. Codes 067 and 068 reach only the
-                ' setting-based branches.
-                If BE.Codigo_Documento = "001" Then
+                If BE.Codigo_Documento = "001" Or BE.Codigo_Documento = "067" Then
                     Escritor.WriteLine(("    RUC: " + Aux_Identidad).PadRight(separacion_impresion))
                     Ticket.TextoIzquierda(("    RUC: " + Aux_Identidad).PadRight(separacion_impresion))
-                ElseIf BE.Codigo_Documento = "002" Then
+                ElseIf BE.Codigo_Documento = "002" Or BE.Codigo_Documento = "068" Then
                     If S_Total > CStr(System.Configuration.ConfigurationManager.AppSettings("importe_doc_obligatorio_pos")) Then
                         Escritor.WriteLine(("    DNI: " + Aux_Identidad).PadRight(separacion_impresion))
                         Ticket.TextoIzquierda(("    DNI: " + Aux_Identidad).PadRight(separacion_impresion))
@@ -654,6 +651,7 @@ Partial Public Class VentaRapidaRetailEC
             End If
 
         Catch ex As System.Exception
+            If Escritor IsNot Nothing Then Escritor.Close()
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message(), My.Resources.problema)
         End Try
     End Sub

@@ -13,6 +13,7 @@ Partial Public Class VentaRapidaRetailEdit
     ''' whether the text file is also sent to the print port.
     ''' </summary>
     Sub Imprimir_Ticket_FT_BV_Electronico(ByVal NroDoc As String, ByVal Imprimir As Boolean)
+        Dim sw As StreamWriter = Nothing
         Try
             'NRO DE SERIE
             Dim oMPrinter As New SPM.ImprimirTicket
@@ -66,7 +67,7 @@ Partial Public Class VentaRapidaRetailEdit
 
 
             Dim strRuta As String = ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim sw As StreamWriter = File.CreateText(strRuta)
+            sw = File.CreateText(strRuta)
 
             ' The drawer opens only when a payment row has code '001', and it opens before
             ' anything is printed.
@@ -517,6 +518,7 @@ Partial Public Class VentaRapidaRetailEdit
             End If
 
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             ' Any failure above ends the ticket at that point and shows the support message with
             ' the exception text.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)

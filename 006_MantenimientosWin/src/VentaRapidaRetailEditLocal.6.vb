@@ -19,6 +19,7 @@ Partial Public Class VentaRapidaRetailEditLocal
     ''' alert and is not rethrown.
     ''' </summary>
     Sub Imprimir_Ticket_FT_BV_Electronico(ByVal NroDoc As String, ByVal Imprimir As Boolean)
+        Dim DocImpresion As StreamWriter = Nothing
         Try
             Dim Print_Tck As New SPM.ImprimirTicket
             Dim cur_cod As String = String.Empty
@@ -66,7 +67,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             ' example "0.7055475.txt". The folder setting must end with a path separator.
             ' CreateText overwrites any existing file of the same name.
             Aleatorio = System.Configuration.ConfigurationManager.AppSettings("ruta_impresion_pos") & Rnd() & ".txt"
-            Dim DocImpresion As StreamWriter = File.CreateText(Aleatorio)
+            DocImpresion = File.CreateText(Aleatorio)
             ' The cash drawer opens only when a payment of form "001" is present. This happens
             ' before anything is printed.
             Dim Pagos As DataRow() = Tabla_FPV.Select("codigo_forma_pagoventa='" & "001" & "'")
@@ -562,6 +563,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             End If
 
         Catch ex As Exception
+            If DocImpresion IsNot Nothing Then DocImpresion.Close()
             ' Every failure ends here with a generic support message plus the exception text.
             ' Output already sent to Print_Tck is not undone.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.Resources.problema)
