@@ -249,6 +249,7 @@ Partial Public Class Tran_Orden_Compra_Edit
                 End If
 
                 Dim aprobado As Boolean = False
+                Dim fallo As Boolean = False
                 Dim msg As New Mensaje_Confirmacion
                 msg.Titulo = "Pregunta"
                 msg.Mensaje = "¿Desea Liquidar la Orden de Compra N°: " & nro
@@ -256,14 +257,15 @@ Partial Public Class Tran_Orden_Compra_Edit
 
                 If msg.Respuesta = True Then
                     ' Only lines with cantidad_atendida below cantidad are liquidated. aprobado
-                    ' ends up holding the result of the last such line. If no line is short, or
+                    ' is True only if every such line succeeds. If no line is short, or
                     ' the user declines, aprobado stays False and the order is not moved to 40.
                     For Each FilaItem As DataRow In TB.Rows
                         If FilaItem.Item("cantidad_atendida") < FilaItem.Item("cantidad") Then
                             If Compra_Orden_BL.liquidarItem(code, BE.IdAuditoria, FilaItem.Item("codigo_producto"), "EL ITEM " & FilaItem.Item("codigo_producto") & " CAMBIO AL ESTADO LIQUIDADO.") Then
-                                aprobado = True
+                                If Not fallo Then aprobado = True
                             Else
                                 aprobado = False
+                                fallo = True
                             End If
                         End If
                     Next
