@@ -136,8 +136,8 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
                     moneda = ""
                 End If
                 Nuevo("proveedor_cuenta") = cuenta
-                Nuevo("proveedor_cuenta_moneda") = banco
-                Nuevo("proveedor_cuenta_banco") = moneda
+                Nuevo("proveedor_cuenta_moneda") = moneda
+                Nuevo("proveedor_cuenta_banco") = banco
 
                 Nuevo("almacen_abreviado") = R_DET.Item("abreviado")
                 ' This overwrites the forma_pago and condicion_pago set from the header controls
