@@ -54,6 +54,32 @@ Public Class ComercialTests
     End Sub
 
     <Fact>
+    Public Sub VendedorEditadoConSuMismoDocumentoSeGrabaYConservaSuTelefono()
+        Dim dni = CStr(New Random().Next(10000000, 99999999))
+        Try
+            Using pantalla As New VendedorEdit
+                pantalla.Id_Registro = 0
+                pantalla.Show()
+                Ctl(pantalla, "txtDesc").EditValue = "VENDEDOR HC " & dni
+                Ctl(pantalla, "txtNroDoc").EditValue = dni
+                Ctl(pantalla, "txtTelefono").EditValue = "987654321"
+                Ctl(pantalla, "chkMayorista").EditValue = "N"
+                pantalla.Grabar()
+            End Using
+            Dim id = CInt(Ejecutar("SELECT codigo_vendedor FROM vendedor WHERE documento_identidad = @d", "@d", dni))
+            Using pantalla As New VendedorEdit
+                pantalla.Id_Registro = id
+                pantalla.Show()
+                Ctl(pantalla, "txtDesc").EditValue = "VENDEDOR HC2 " & dni
+                pantalla.Grabar()
+            End Using
+            Assert.Equal("VENDEDOR HC2 " & dni & " 987654321", Ejecutar("SELECT vendedor || ' ' || telefono FROM vendedor WHERE codigo_vendedor = @id", "@id", id))
+        Finally
+            Ejecutar("DELETE FROM vendedor WHERE documento_identidad = @d", "@d", dni)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ClienteGuardaSuZonaYSusLocalesYLaPantallaLosMuestra()
         Dim dni = CStr(New Random().Next(10000000, 99999999))
         Dim BE As New Persona_BE With {.Persona = "CLIENTE HC " & dni, .Tipo_Identidad = "02", .Numero_Identidad = dni, .Flag_PNatural = "S", .Codigo_Estado = "01",

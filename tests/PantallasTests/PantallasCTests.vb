@@ -84,6 +84,31 @@ Public Class PantallasCTests
         End Try
     End Sub
 
+    ''' <summary>Pedidos en Consignación: the lines of the order clicked are dropped when the keyboard moves to another order, so Recepcionar
+    ''' never sends one order's lines under another's header.</summary>
+    <Fact>
+    Public Sub ElDetalleDeUnPedidoNoQuedaBajoOtroPedidoDeLaLista()
+        Dim pedidos = {1, 2}.Select(Function(i) CInt(Ejecutar("INSERT INTO pedido (fecha, idalmacen, idtipo_transferencia) VALUES (@f, 1, 1) RETURNING idpedido", "@f", Now))).ToArray()
+        Ejecutar("INSERT INTO pedido_detalle (idpedido, secuencia, codigo_producto, cantidad) VALUES (@p, 1, 'HC-A', 5)", "@p", pedidos(0))
+        Try
+            Using pantalla As New TransferenciasConsignacion
+                pantalla.Show()
+                Esperar(Function() Ctl(pantalla, "gcPrincipal").DataSource IsNot Nothing)
+                Ctl(pantalla, "gcPrincipal").DataSource = New Pedidos_BL().tranferenciaPedidos(Today, Today, "a.idpedido IN (" & String.Join(",", pedidos) & ")")
+                Dim vista = Ctl(pantalla, "gvPrincipal"), detalle = Function() CType(Ctl(pantalla, "gcDetalle").DataSource, DataTable)
+                Dim fila = Function(id As Integer) Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idpedido")) = id)
+                vista.FocusedRowHandle = fila(pedidos(0))
+                pantalla.detalle()
+                Esperar(Function() detalle() IsNot Nothing AndAlso detalle().Rows.Count > 0)
+                vista.FocusedRowHandle = fila(pedidos(1))
+                Assert.Equal(0, detalle().Rows.Count)
+            End Using
+        Finally
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", pedidos(0))
+            Ejecutar("DELETE FROM pedido WHERE idpedido IN (@a, @b)", "@a", pedidos(0), "@b", pedidos(1))
+        End Try
+    End Sub
+
     <Fact>
     Public Sub RecepcionPorPickingPideElPrivilegioEIngresaSoloLoContado()
         Dim transito = Almacen("HC TRANSITO"), destino = Almacen("HC DESTINO")

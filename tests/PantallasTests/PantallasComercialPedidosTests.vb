@@ -445,6 +445,19 @@ Public Class PantallasComercialPedidosTests
         End Using
     End Sub
 
+    ''' <summary>Reg. Doc. Ventas: VENTA (01, against stock) picked with Consignación ticked is kept and unticks Consignación (the untick put the
+    ''' default motive, VENTA CONTRA GUIA, in its place).</summary>
+    <Fact>
+    Public Sub RegDocVentasConConsignacionMarcadaTomaElMotivoVenta()
+        Using pantalla As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "", .Flag_consignacion = "N"}
+            pantalla.Show()
+            Ctl(pantalla, "busDocumento").Codigo = "001"
+            Ctl(pantalla, "chkConsignacion").EditValue = "S"
+            Ctl(pantalla, "cboMotivo").EditValue = "01"
+            Assert.Equal({"01", "N"}, {CStr(Ctl(pantalla, "cboMotivo").EditValue), CStr(Ctl(pantalla, "chkConsignacion").EditValue)})
+        End Using
+    End Sub
+
     ''' <summary>Reg. Doc. Ventas (its menu row's Nuevo): an invoice against a guide (VENTA CONTRA GUIA) whose line Agregar takes from the guide
     ''' (VisorGuias) leaves the guide invoiced and not offered again.</summary>
     <Fact>

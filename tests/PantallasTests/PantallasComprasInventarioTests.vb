@@ -43,6 +43,36 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
+    ''' <summary>Editar on an order whose prices include IGV 18, with a taxed line of 118 and an exempt one of 50: the tax is backed out
+    ''' of the taxed line only, so the subtotal is 100 and the tax 18.</summary>
+    <Fact>
+    Public Sub OrdenConIGVIncluidoNoGravaLaLineaInafecta()
+        Dim orden As New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
+            .area_trabajo = "1", .Solicitante = "ADMIN", .Local_Exterior = "L", .Incluye_Impuesto = "S", .Porc_Impuesto = 18, .Detalles = New List(Of Compra_Orden_BE.DetalleBE)}
+        orden.Detalles.Add(New Compra_Orden_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Descripcion_Articulo = "JEAN CLASICO AZUL 30", .Flag_Inafecto = "N", .Marca = "", .Obs = "", .Cantidad = 1, .Precio_Unitario = 118, .Precio_Total = 118, .Codigo_UniMed = "01", .idalmacen = 1})
+        orden.Detalles.Add(New Compra_Orden_BE.DetalleBE With {.Codigo_Producto = "1000100002", .Descripcion_Articulo = "JEAN CLASICO NEGRO 32", .Flag_Inafecto = "S", .Marca = "", .Obs = "", .Cantidad = 1, .Precio_Unitario = 50, .Precio_Total = 50, .Codigo_UniMed = "01", .idalmacen = 1})
+        Using pantalla As New Tran_Orden_Compra_Edit With {.Id_Registro = Compra_Orden_BL.Nuevo(orden, Nothing, Nothing)}
+            pantalla.Show()
+            Assert.Equal(100D, CDec(Ctl(pantalla, "txtSubTotal").EditValue))
+            Assert.Equal(18D, CDec(Ctl(pantalla, "txtImpuesto").EditValue))
+        End Using
+    End Sub
+
+    ''' <summary>Editar on an attended order (state 10): Grabar is off, as for an annulled or approved one.</summary>
+    <Fact>
+    Public Sub OrdenAtendidaNoSeGrabaDeNuevo()
+        Dim orden As New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
+            .area_trabajo = "1", .Solicitante = "ADMIN", .Local_Exterior = "L", .Detalles = New List(Of Compra_Orden_BE.DetalleBE) From {New Compra_Orden_BE.DetalleBE With {
+                .Codigo_Producto = "1000100001", .Descripcion_Articulo = "JEAN CLASICO AZUL 30", .Marca = "", .Obs = "", .Cantidad = 1, .Precio_Unitario = 25, .Precio_Total = 25,
+                .Codigo_UniMed = "01", .idalmacen = 1}}}
+        Dim id = Compra_Orden_BL.Nuevo(orden, Nothing, Nothing)
+        Ejecutar("UPDATE compras_orden_cabecera SET codigo_estado = '10' WHERE idorden = @id", "@id", id)
+        Using pantalla As New Tran_Orden_Compra_Edit With {.Id_Registro = id}
+            pantalla.Show()
+            Assert.False(Ctl(pantalla, "btnGrabar").Enabled)
+        End Using
+    End Sub
+
     ''' <summary>Editar on an order of two lines, Imprimir: the approval route (Compra_Orden_BL.rutaAprobacion, sorted by secuencia) is read
     ''' and the order previews both lines through its type's layout (a foreign one, Orden_Compra_Internacional 5063).</summary>
     <Fact>

@@ -205,6 +205,32 @@ Public Class PantallasFinanzasTests
         End Try
     End Sub
 
+    ''' <summary>Programacion Pagos (its menu row): Aprobar answered Sí whose comment is closed with Salir leaves the schedule unapproved.</summary>
+    <Fact>
+    Public Sub ProgramacionNoSeApruebaSinSuComentario()
+        Dim codigo = Documento_Recepcion_Programacion_BL.Nuevo(New Documento_Recepcion_Programacion_BE With {.Fecha_Pago = Today, .Glosa = "PAGOS SIN COMENTARIO"}, Nothing)
+        Try
+            Using principal As New Principal, t As New Timer With {.Interval = 200}
+                principal.Show()
+                Dim lista As Tran_Documento_Recepcion_Programacion = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Documento_Recepcion_Programacion"))
+                lista.Actualizar()
+                Terminado(Ctl(lista, "BackgroundWorker1"))
+                Dim tb = DirectCast(Ctl(lista, "GridControl1").DataSource, DataTable)
+                Ctl(lista, "BandedGridView1").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("codigo_programacion = '" & codigo & "'")(0))
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of Motivo_Referencia).ToList()
+                                           f.Salir()
+                                       Next
+                                   End Sub
+                t.Start()
+                Confirmando(AddressOf lista.Aprobar)
+            End Using
+            Assert.Equal("N", Ejecutar("SELECT COALESCE(flag_aprobado, 'N') FROM documento_recepcion_programacion WHERE codigo_programacion = @c", "@c", CStr(codigo)))
+        Finally
+            Ejecutar("DELETE FROM documento_recepcion_programacion WHERE codigo_programacion = @c", "@c", CStr(codigo))
+        End Try
+    End Sub
+
     ''' <summary>Contabilizar Ventas Crédito (319): a collection of Ver Cancelación (298) is posted with its cash on the debit, and the list shows its voucher.</summary>
     <Fact>
     Public Sub CobranzaDeCreditoSeContabilizaConSuDebe()
@@ -515,6 +541,40 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Facturación (299): cash over what is due gives the change as a negative line, the same when the collection is saved once more.</summary>
+    <Fact>
+    Public Sub FacturacionDaElVueltoAunqueSeGrabeOtraVez()
+        Dim doc = VentaAlCredito(80D)
+        Using F As New Tran_Cuentas_x_Cobrar_DetalleDoc
+            F.Codigo_Movimiento_Caja = doc.IdTransaccion : F.Pendiente = PorCobrar(doc).Value
+            F.Show()
+            F.EfectivoSoles_Actualizar(100D)
+            F.GrabarMovimiento() : F.GrabarMovimiento()   ' a save tried again
+            Assert.Equal(-20D, CDec(DirectCast(Ctl(F, "GridControl2").DataSource, DataTable).Select("codigo_forma_pagoventa='000'")(0)("importe_total")))
+            Assert.Equal(20D, CDec(Ctl(F, "s_cambio").Text))
+        End Using
+    End Sub
+
+    ''' <summary>Facturación (299): a payment added after one was removed is removed alone, the others stay.</summary>
+    <Fact>
+    Public Sub FacturacionQuitaSoloElPagoElegido()
+        Dim doc = VentaAlCredito(90D)
+        Using F As New Tran_Cuentas_x_Cobrar_DetalleDoc
+            F.Codigo_Movimiento_Caja = doc.IdTransaccion : F.Pendiente = PorCobrar(doc).Value
+            F.Show()
+            Dim pagos = DirectCast(Ctl(F, "GridControl2").DataSource, DataTable)
+            Dim Quitar = Sub()   ' the soles cash line, with Eliminar answered Sí
+                             Ctl(F, "GridView1").FocusedRowHandle = pagos.Rows.IndexOf(pagos.Select("codigo_moneda='01'")(0))
+                             Confirmando(AddressOf F.EliminarFPV)
+                         End Sub
+            F.EfectivoSoles_Actualizar(10D) : F.EfectivoDolares_Actualizar(5D)
+            Quitar()
+            F.EfectivoSoles_Actualizar(20D)
+            Quitar()
+            Assert.Equal({"02"}, pagos.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codigo_moneda"))))
+        End Using
+    End Sub
+
     ''' <summary>What Facturación (299) offers to collect of the document (its menu's list, 9502); Nothing when it is not offered.</summary>
     Private Shared Function PorCobrar(doc As Documento_Transaccion_BE) As Decimal?
         Dim filas = Busqueda_Nuevo_BL.Listar("", "", 9502, False, True).Select("codigo_movimiento_caja=" & doc.IdTransaccion)
@@ -652,6 +712,33 @@ Public Class PantallasFinanzasTests
             .idtransaccion = CInt(Ejecutar("SELECT idtransaccion FROM credito_documento WHERE idcredito = @c", "@c", id)), .fecha = Today, .codigo_moneda = "01",
             .importe = 40D, .importe_mn = 40D, .importe_me = 10.67D, .tipo_cambio = 3.75D}})
         Assert.True(Bloqueado())
+    End Sub
+
+    ''' <summary>Asiento (Tran_Voucher_Edit), Grabar: a voucher whose debe and haber differ is refused (El Asiento esta descuadrado), not saved.</summary>
+    <Fact>
+    Public Sub AsientoDescuadradoNoSeGraba()
+        Dim glosa = "DESCUADRE " & Now.Ticks
+        Using F As New Tran_Voucher_Edit With {.Anio_Contable = 2026, .Mes_Contable = 3, .Codigo_Libro = "DI"}
+            F.Show()
+            Ctl(F, "txtConcepto").EditValue = glosa
+            Ctl(F, "txtTipoCambio").EditValue = 3.75D
+            Dim TB = CType(Ctl(F, "GridControl1").DataSource, DataTable)
+            For Each dh In {"D", "H"}
+                Dim r = TB.NewRow()
+                For Each c As DataColumn In TB.Columns
+                    r(c) = If(c.DataType Is GetType(String), CObj(""), If(c.DataType Is GetType(Date), CObj(New Date(2026, 3, 16)), CObj(0)))
+                Next
+                r("cuenta") = If(dh = "D", "6361", "1041") : r("dh") = dh : r("importe_soles") = If(dh = "D", 100D, 90D) : r("codigo_moneda") = "01"
+                TB.Rows.Add(r)
+            Next
+            Confirmando(Sub() F.Grabar())
+        End Using
+        Try
+            Assert.Equal(0L, CLng(Ejecutar("SELECT COUNT(*) FROM voucher WHERE glosa = @g", "@g", glosa)))
+        Finally
+            Ejecutar("DELETE FROM voucher_detalle WHERE idvoucher IN (SELECT idvoucher FROM voucher WHERE glosa = @g)", "@g", glosa)
+            Ejecutar("DELETE FROM voucher WHERE glosa = @g", "@g", glosa)
+        End Try
     End Sub
 
     ''' <summary>Cuenta Corriente Por Cliente (108, its menu row): each document and collection in soles (one in dollars at its soles, a dollar document

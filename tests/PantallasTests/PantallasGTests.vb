@@ -245,6 +245,23 @@ Public Class PantallasGTests
         End Try
     End Sub
 
+    ''' <summary>Rol de Pedido: a period picked after the first one shows its own saved weeks, numbered from S1, and only them; Grabar keeps them.</summary>
+    <Fact>
+    Public Sub Transferencias_ParametroOtroPeriodoMuestraSuRolGrabado()
+        Ejecutar("INSERT INTO reposicion_rol_pedido (periodo, semana, dia_lunes) VALUES (2091, 1, -5)")
+        Try
+            Using pantalla As New Transferencias_Parametro
+                pantalla.Show()
+                Ctl(pantalla, "sePeriodoRol").EditValue = 2091D
+                Dim semana = DirectCast(Ctl(pantalla, "gcRolPedido").DataSource, DataTable).Select("periodo = 2091")
+                Assert.Equal({"S1", "-5"}, {CStr(semana(0)("semana")), CStr(semana(0)("dia_lunes"))})
+                Assert.Equal(1, CInt(Ctl(pantalla, "gvRolPedido").RowCount))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM reposicion_rol_pedido WHERE periodo = 2091")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ReposicionesLocalEditUnCornerVaConPersonaYNoConSucursal()
         Using pantalla As New ReposicionesLocalEdit With {.idlocal = 2}

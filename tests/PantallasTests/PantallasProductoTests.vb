@@ -243,6 +243,42 @@ Public Class PantallasProductoTests
         End Try
     End Sub
 
+    ''' <summary>Máximo y Mínimos (251), Editar: a limit switched to a product that has its own limit in the warehouse is refused (the edit
+    ''' skipped the duplicate check, and Topes then saved over the other product's limit).</summary>
+    <Fact>
+    Public Sub TopeEditadoNoPasaAOtroProductoConTope()
+        Try
+            TelviZo.BusinessLogic.Producto_BL.nuevoTope(510, 1, 5, "1000100001")
+            TelviZo.BusinessLogic.Producto_BL.nuevoTope(510, 2, 9, "1000100002")
+            Using pantalla As New TopeEdit With {.Idalmacen = 510, .Codigo_producto = "1000100001"}
+                pantalla.Show()
+                Ctl(pantalla, "cboProductos").Codigo = "1000100002"
+                Ctl(pantalla, "btnAceptar").PerformClick()
+                Assert.NotEqual("1", CStr(pantalla.Tag))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM producto_tope WHERE idalmacen = 510 AND codigo_producto IN ('1000100001', '1000100002')")
+        End Try
+    End Sub
+
+    ''' <summary>Máximo y Mínimos (251): a user who may export products but not delete them gets no Eliminar (it followed the export right).</summary>
+    <Fact>
+    Public Sub TopesSinPermisoDeEliminarNoMuestranEliminar()
+        General.TB_Acceso = New DataTable
+        General.TB_Acceso.Columns.Add("codigo", GetType(Integer))
+        General.TB_Acceso.Columns.Add("tipo_acceso", GetType(Integer))
+        General.TB_Acceso.Rows.Add(General.ePrograma.MantenimientoProducto, eTipoAcceso.Exportacion)
+        Try
+            Using pantalla As New Topes
+                pantalla.Show()
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, DirectCast(Ctl(pantalla, "btnEliminar"), DevExpress.XtraBars.BarItem).Visibility)
+            End Using
+        Finally
+            General.TB_Acceso = Nothing
+        End Try
+    End Sub
+
     ''' <summary>The line the quick sale (93, from the menu) makes of the product found by its code.</summary>
     Private Shared Function LineaDeVentaRapida(cod As String) As DataRow
         Using principal As New Principal

@@ -387,6 +387,28 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(CDec(TelviZo.BusinessLogic.Kardex_BL.traerDetallePorDocVenta(id).Rows(0)("costo_movimientod")), CDec(entrada("costo_movimientod")))
     End Sub
 
+    ''' <summary>A quantity above the balance refused on one line of the credit note leaves that line at 0 and the quantity already given
+    ''' on the other line, with its Ok.</summary>
+    <Fact>
+    Public Sub Nota_de_credito_que_rechaza_una_cantidad_conserva_la_de_otra_linea()
+        Dim BE = Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118))
+        BE.Detalles(0).Cantidad = 2 : BE.Detalles(0).Precio_Unitario = 29.5D : BE.Detalles(0).Importe_Total = 59
+        BE.Detalles.Add(New Documento_Caja_BE.DetalleBE With {.Secuencia = 2, .Codigo_Producto = Venta.Producto, .Cantidad = 2, .Precio_Unitario = 29.5D, .Importe_Total = 59, .flag_inafecto = "N"})
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+        Using mdi As New Form With {.IsMdiContainer = True}, pantalla As New VentaRapidaNuevaNCLocal With {.Idtransaccion = id}
+            mdi.Show()
+            pantalla.MdiParent = mdi
+            pantalla.Show()
+            Dim lineas As DataTable = Ctl(pantalla, "GridControl1").DataSource
+            Dim vista = Ctl(pantalla, "GridView2")
+            vista.FocusedRowHandle = 0
+            vista.SetFocusedRowCellValue("cantidad", 1)
+            vista.FocusedRowHandle = 1
+            vista.SetFocusedRowCellValue("cantidad", 3)
+            Assert.Equal("1 True 0", lineas.Rows(0)("cantidad") & " " & lineas.Rows(0)("Ok") & " " & lineas.Rows(1)("cantidad"))
+        End Using
+    End Sub
+
     ''' <summary>A sale's manual credit note (VentaRapidaNuevaNCLocal, Imprimir, Manual, DocManual's motive and proposed number, Si): saved as the
     ''' credit note 003 (doc_notacredito_manual) with that number, and the series of 003 moves on to it, so the next one is proposed the number after it.</summary>
     <Fact>
@@ -500,6 +522,24 @@ Public Class PantallasPuntoVentaTests
             Assert.True(CDec(linea("precio_unitario")) > 0)
             Assert.Equal(CDec(linea("importe_total")), CDec(linea("cantidad")) * CDec(linea("precio_unitario")))
             Assert.True(CDec(linea("importe_impuesto")) > 0)
+        End Using
+    End Sub
+
+    ''' <summary>Deleting a quick sale's line that is tied to a bag (its codigo_amarre) takes only the lines tied to that bag; the
+    ''' sale's other line stays.</summary>
+    <Fact>
+    Public Sub Venta_rapida_elimina_la_linea_amarrada_y_deja_las_otras()
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            Ctl(pantalla, "busGeneral").Codigo = "2000100001"
+            Dim lineas As DataTable = Ctl(pantalla, "GridControl1").DataSource
+            Dim amarrada = lineas.Select("codigo_producto = '" & Venta.Producto & "'").Single()
+            amarrada("codigo_amarre") = "BOLSA"
+            Ctl(pantalla, "GridView2").FocusedRowHandle = Ctl(pantalla, "GridView2").GetRowHandle(lineas.Rows.IndexOf(amarrada))
+            Confirmando(AddressOf pantalla.Eliminar)
+            Assert.Equal({"2000100001"}, CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(f) CStr(f("codigo_producto"))))
         End Using
     End Sub
 
@@ -806,6 +846,30 @@ Public Class PantallasPuntoVentaTests
         Assert.Equal(BE.Documento, CStr(Ejecutar("SELECT documento FROM cabecera_documento WHERE idtransaccion = @id", "@id", BE.Idtransaccion)))
         Dim ticket = Directory.GetFiles(Path.Combine(ConfigurationManager.AppSettings("ruta_impresion_pos"), "impresora"), BE.Documento & "_*.txt").Single()
         Assert.Contains(" " & BE.Documento, File.ReadAllText(ticket))
+    End Sub
+
+    ''' <summary>A company address (direccion_empresa) shorter than the ticket's two address lines still gives the quick sale's ticket,
+    ''' with the address.</summary>
+    <Fact>
+    Public Sub Ticket_de_venta_rapida_con_direccion_corta()
+        Dim BE = Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59))
+        BE.Codigo_Documento = "068"
+        Dim direccion = ConfigurationManager.AppSettings("direccion_empresa")
+        ConfigurationManager.AppSettings.Set("direccion_empresa", "AV. LOS OLIVOS 250 - LIMA")
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla As VentaRapidaRetail = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetail"))
+                Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                BE.Idtransaccion = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+                GetType(VentaRapidaRetail).GetField("BE", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(pantalla, BE)
+                pantalla.Imprimir_Ticket(CStr(BE.Idtransaccion), True)
+            End Using
+        Finally
+            ConfigurationManager.AppSettings.Set("direccion_empresa", direccion)
+        End Try
+        Dim ticket = Directory.GetFiles(Path.Combine(ConfigurationManager.AppSettings("ruta_impresion_pos"), "impresora"), BE.Documento & "_*.txt").Single()
+        Assert.Contains("AV. LOS OLIVOS 250 - LIMA", File.ReadAllText(ticket))
     End Sub
 
     ''' <summary>95 (VentaRapidaRetailEditLocal) reprints an electronic quick sale with its IGV (OP. I.G.V.), which the header it loads gave as 0.</summary>
