@@ -108,10 +108,7 @@ Public Class Tran_Proforma_Concurso
                     For fila As Integer = 0 To ds.RowCount - 1
                         ' Every row gets its own cantidad. For example, rows of 3 and 5 get 3
                         ' and 5, so the Max summary shows 5.
-                        Dim cantidad_aprobada As Decimal = 0
-                        For i As Integer = 0 To ds.RowCount - 1
-                            If i = fila Then cantidad_aprobada += ds.GetValue(i, "cantidad")
-                        Next
+                        Dim cantidad_aprobada As Decimal = ds.GetValue(fila, "cantidad")
                         ds.SetValue(fila, "flag_aprobado", e.Editor.EditValue)
                         ds.SetValue(fila, "obs", "")
                         ds.SetValue(fila, "cantidad_aprobada", cantidad_aprobada)
@@ -127,10 +124,7 @@ Public Class Tran_Proforma_Concurso
             ElseIf e.DataField.FieldName = "idpersona" Then
 
                 For fila As Integer = 0 To ds.RowCount - 1
-                    Dim cantidad_aprobada As Decimal = 0
-                    For i As Integer = 0 To ds.RowCount - 1
-                        If i = fila Then cantidad_aprobada += ds.GetValue(i, "cantidad")
-                    Next
+                    Dim cantidad_aprobada As Decimal = ds.GetValue(fila, "cantidad")
                     ds.SetValue(fila, "flag_aprobado", "S")
                     ds.SetValue(fila, "cantidad_aprobada", cantidad_aprobada)
                 Next
