@@ -483,13 +483,7 @@ Partial Public Class Tran_Cuentas_x_Cobrar_DetalleDoc
     End Sub
 
     Private Function SiguienteSecuencia() As Integer
-        Dim Maximo As Integer = 0
-        For Each dr As DataRow In Tabla_FPV.Rows
-            If dr.RowState <> DataRowState.Deleted AndAlso Not IsDBNull(dr("secuencia_movimiento")) AndAlso CInt(dr("secuencia_movimiento")) > Maximo Then
-                Maximo = CInt(dr("secuencia_movimiento"))
-            End If
-        Next
-        Return Maximo + 1
+        Return CInt(Val(Tabla_FPV.Compute("MAX(secuencia_movimiento)", "").ToString())) + 1
     End Function
 
 End Class
