@@ -282,7 +282,7 @@ Public Class Tran_Cuenta_Partida_Concepto
                 End If
                 If Plan_Contable_BL.Obtener_Variable(Partida_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "anexo_obligatorio") = "S" Then
                     busAnexo.Enabled = True
-                    busAnexo.Filtro = "idtipoanexo='" & Replace(Convert.ToString(Plan_Contable_BL.Obtener_Variable(Partida_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "idtipoanexo")), "'", "''") & "'"
+                    busAnexo.Filtro = "idtipoanexo='" & Replace(Plan_Contable_BL.Obtener_Variable(Partida_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "idtipoanexo"), "'", "''") & "'"
                     busAnexo.Codigo = ""
                     busAnexo.popTexto.EditValue = ""
                 Else
@@ -300,7 +300,7 @@ Public Class Tran_Cuenta_Partida_Concepto
                 End If
                 If Plan_Contable_BL.Obtener_Variable(Concepto_Contable_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "anexo_obligatorio") = "S" Then
                     busAnexo.Enabled = True
-                    busAnexo.Filtro = "idtipoanexo='" & Replace(Convert.ToString(Plan_Contable_BL.Obtener_Variable(Concepto_Contable_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "idtipoanexo")), "'", "''") & "'"
+                    busAnexo.Filtro = "idtipoanexo='" & Replace(Plan_Contable_BL.Obtener_Variable(Concepto_Contable_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "idtipoanexo"), "'", "''") & "'"
                     busAnexo.Codigo = ""
                     busAnexo.popTexto.EditValue = ""
                 Else

@@ -479,14 +479,6 @@ Partial Public Class Tran_Documento_Venta_Edit
                 rptDocumento.pgVentas.DataMember = "TB_DOCUMENTO_VENTA"
                 rptDocumento.pgVentas.BestFit()
                 rptDocumento.ShowPreview()
-
-                ' Puts back the detail lines that the brand summary replaced, so the edit grid
-                ' shows the document lines again.
-                If BE.Idliqconripley > 0 Then
-                    TB = tbdetalcopy
-                    TB.AcceptChanges()
-                    tbdetalcopy = Nothing
-                End If
             End If
 
 
@@ -495,6 +487,8 @@ Partial Public Class Tran_Documento_Venta_Edit
             ' exception message in the alert.
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         Finally
+            ' Puts back the detail lines that the brand summary replaced, so the edit grid
+            ' shows the document lines again.
             If tbdetalcopy IsNot Nothing Then
                 TB = tbdetalcopy
                 TB.AcceptChanges()

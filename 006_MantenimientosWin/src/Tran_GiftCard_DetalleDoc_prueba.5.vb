@@ -204,7 +204,6 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             End If
             sw.WriteLine("<Fin>")
 
-            sw.Close()
             End Using
 
         Catch ex As Exception
@@ -265,7 +264,6 @@ Partial Public Class Tran_GiftCard_DetalleDoc_prueba
             sw.WriteLine(("Usuario: " & ConfigurationManager.AppSettings("usuario_id")).PadRight(22) & (BEGiftPos.Fecha.Date & " " & Format(BEGiftPos.Fecha, "H:mm")).PadLeft(16))
             sw.WriteLine(Chr(27) & "d" & Chr(8))
             sw.WriteLine(Chr(27) & "i")
-            sw.Close()
             End Using
 
 

@@ -304,8 +304,6 @@ Partial Public Class Tran_Orden_Compra_List
                     If BEAprobacionCuentaContable.Idgrupo_aprobacion > 0 Then
                         aprobacionPPTO = True
                         Exit For
-                    Else
-                        aprobacionPPTO = False
                     End If
                 Next
                 If aprobacionPPTO Then

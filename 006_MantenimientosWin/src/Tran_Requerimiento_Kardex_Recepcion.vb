@@ -22,7 +22,6 @@ Public Class Tran_Requerimiento_Kardex_Recepcion
         ' Yes asks the worker to cancel and lets the form close. No or Cancel keep the form open.
         If BackgroundWorker1.IsBusy Then
             If MessageBox.Show("¿Desea Cancelar la Consulta?", "Salir", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning) = DialogResult.Yes Then
-                BackgroundWorker1.WorkerSupportsCancellation = True
                 BackgroundWorker1.CancelAsync()
             Else
                 e.Cancel = True
@@ -76,7 +75,6 @@ Public Class Tran_Requerimiento_Kardex_Recepcion
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Actualizar_Inicio()
-        If BackgroundWorker1.CancellationPending Then e.Cancel = True
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
