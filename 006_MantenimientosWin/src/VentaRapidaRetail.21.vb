@@ -723,12 +723,13 @@ Partial Public Class VentaRapidaRetail
             If Not ValidaImpresion Then
 
 
-                ' Ticket errors are swallowed and leave bOk_Ticket False. Errors from preImpreso
+                ' Ticket errors are shown to the user and leave bOk_Ticket False. Errors from preImpreso
                 ' reach the outer handler and skip the reset and clearing below.
                 Try
                     Ticket(ID)
                     bOk_Ticket = True
                 Catch ex As Exception
+                    MsgBox("No se imprimió el ticket: " + ex.Message)
                 End Try
 
             Else

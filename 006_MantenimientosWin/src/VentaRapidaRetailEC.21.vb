@@ -644,7 +644,7 @@ Partial Public Class VentaRapidaRetailEC
                     End If
                 End If
 
-                ' Ticket printing errors are ignored. flagBoleta is set only when Ticket
+                ' Ticket printing errors are shown to the user. flagBoleta is set only when Ticket
                 ' returns normally.
                 If ValidaImpresion = False Then
                     Try
@@ -652,7 +652,7 @@ Partial Public Class VentaRapidaRetailEC
                         flagBoleta = True
 
                     Catch ex As Exception
-
+                        MsgBox("No se imprimió el ticket: " + ex.Message)
                     End Try
 
                 Else
