@@ -375,7 +375,9 @@ Partial Public Class VentaRapidaRetail
                 ' keeps the file open while the image is in use.
                 Dim existe As Boolean = My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                 If existe Then
+                    Dim anterior As Image = Me.peFoto.Image
                     Me.peFoto.Image = Image.FromFile(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
+                    If anterior IsNot Nothing Then anterior.Dispose()
                 Else
                 End If
             End If
@@ -461,11 +463,12 @@ Partial Public Class VentaRapidaRetail
             Dim break As New Encuesta
             break.IdPersona = Aux_Codigo
             break.ShowDialog()
+            break.Dispose()
 
             Dim Frm As New FacturaBoletaDocManual
-            Frm.ShowDialog()
-
             Frm.TBTarjeta = TBTarjeta.Copy 'pasar datos de tarjeta
+
+            Frm.ShowDialog()
 
             If Frm.Tag = "1" Then
                 Codigo_Documento = Frm.Codigo_Documento
@@ -507,6 +510,7 @@ Partial Public Class VentaRapidaRetail
                 ' A cancelled document choice returns the screen to the product panel.
                 Validar_Panel_Producto(False, 0)
             End If
+            Frm.Dispose()
         End If
     End Sub
 

@@ -591,6 +591,7 @@ Partial Public Class VentaRapidaRetailEC
             Else
                 Validar_Panel_Producto(False, 0)
             End If
+            frm.Dispose()
 
         End If
 
