@@ -19,8 +19,8 @@ Partial Public Class VentaRapidaRetail
             encuesta.ShowDialog()
 
             Dim Tipo_Doc As New FacturaBoletaDocManual
-            Tipo_Doc.ShowDialog()
             Tipo_Doc.TBTarjeta = TBTarjeta.Copy
+            Tipo_Doc.ShowDialog()
             ' Tag "1" means a document type was confirmed. Any other result resets the form and
             ' the product panel.
             If Tipo_Doc.Tag = "1" Then
@@ -222,11 +222,12 @@ Partial Public Class VentaRapidaRetail
 
 
             Dim Pago_Concesionario As DataRow
+            ' Tabla_FPV is emptied so payments from a previous attempt do not carry into this sale.
+            Tabla_FPV.Clear()
             Pago_Concesionario = Tabla_FPV.NewRow
 
-            ' The sequence number is one past the rows already in Tabla_FPV. This method does not
-            ' clear the table, so rows from an earlier attempt keep their numbers and this row
-            ' follows them.
+            ' The sequence number is one past the rows already in Tabla_FPV. The table was
+            ' cleared above, so this row is the first one.
             Pago_Concesionario.Item("movimiento") = Tabla_FPV.Rows.Count + 1
             Pago_Concesionario.Item("codigo_forma_pagoventa") = "014"
             Pago_Concesionario.Item("codigo_moneda") = "01"
