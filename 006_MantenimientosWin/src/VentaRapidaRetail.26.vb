@@ -168,8 +168,8 @@ Partial Public Class VentaRapidaRetail
     End Sub
 
     Private Sub btnVale_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles btnVale.CheckedChanged
-        ' Vouchers are ignored in points mode.
-        If rgPagaCon.EditValue = "P" Then
+        ' Vouchers are ignored in points mode and when the item is unchecked.
+        If rgPagaCon.EditValue = "P" OrElse Not btnVale.Checked Then
         Else
             If btnVale.Checked Then
                 btnProducto.Checked = False
