@@ -403,10 +403,12 @@ Partial Public Class VentaRapidaRetail
             End If
         Next
 
-        ' A collapsed row gets in only through the label copied from its grouped row. Rows left
-        ' with an empty label are not shown in the grid.
+        ' Only the first row per product, the collapsed one, gets in. The later rows with the
+        ' same code are not shown in the grid.
+        Dim Importados As New System.Collections.Generic.List(Of Object)
         For Each dRow As DataRow In TablaUnitariaSinPromocion.Rows
-            If dRow("glosa_descuento") <> "" Then
+            If Not Importados.Contains(dRow("codigo_producto")) Then
+                Importados.Add(dRow("codigo_producto"))
                 TablaTotal.ImportRow(dRow)
             End If
         Next
