@@ -99,7 +99,7 @@ Partial Public Class VentaRapidaRetail
 
                     ' The counter holds how many units the group in progress has. promo is the
                     ' first of them, and each partner adds one.
-                    contados += 1
+                    contados = 1
 
                     ' Only rows still at P_2X1 = 0 can join, so a unit already in a 2x1 group is
                     ' never used twice. The select is run again for each starting unit, so it sees
@@ -168,7 +168,7 @@ Partial Public Class VentaRapidaRetail
                 'SI EL PRECIO 1 NO TIENE 3X1 CALCULO EL RESTO DE EL PRECIO 1 CON LOS SIGUIENTES PRODUCTOS
                 If promo("P_3x1") = 0 Then
 
-                    contados2 += 1
+                    contados2 = 1
 
                     found2 = TablaUnitaria.Select("PRO_3x1='OK' AND P_3X1=0  AND IDMOTOR_3X1=" & row("IDMOTOR_3X1") & " AND SECUENCIA NOT IN (" & promo("secuencia") & ")")
 
@@ -240,7 +240,7 @@ Partial Public Class VentaRapidaRetail
                 'SI EL PRECIO 1 NO TIENE 4X1 CALCULO EL RESTO DE EL PRECIO 1 CON LOS SIGUIENTES PRODUCTOS
                 If promo("P_4x1") = 0 Then
 
-                    contados3 += 1
+                    contados3 = 1
 
                     found2 = TablaUnitaria.Select("PRO_4x1='OK' AND P_4x1=0  AND IDMOTOR_4x1=" & row("IDMOTOR_4x1") & " AND SECUENCIA NOT IN (" & promo("secuencia") & ")")
 
@@ -329,7 +329,7 @@ Partial Public Class VentaRapidaRetail
                 'SI EL PRECIO 1 NO TIENE 3X2 CALCULO EL RESTO DE EL PRECIO 1 CON LOS SIGUIENTES PRODUCTOS
                 If promo("P_3X2") = 0 Then
 
-                    contados4 += 1
+                    contados4 = 1
 
                     found2 = TablaUnitaria.Select("PRO_3X2='OK' AND P_3X2=0  AND IDMOTOR_3X2=" & row("IDMOTOR_3X2") & " AND SECUENCIA NOT IN (" & promo("secuencia") & ")")
 
@@ -397,7 +397,7 @@ Partial Public Class VentaRapidaRetail
                 'SI EL PRECIO 1 NO TIENE 4X2 CALCULO EL RESTO DE EL PRECIO 1 CON LOS SIGUIENTES PRODUCTOS
                 If promo("P_4x2") = 0 Then
 
-                    contados5 += 1
+                    contados5 = 1
 
                     found2 = TablaUnitaria.Select("PRO_4x2='OK' AND P_4x2=0  AND IDMOTOR_4x2=" & row("IDMOTOR_4x2") & " AND SECUENCIA NOT IN (" & promo("secuencia") & ")")
 
@@ -480,7 +480,7 @@ Partial Public Class VentaRapidaRetail
                 'SI EL PRECIO 1 NO TIENE 4X3 CALCULO EL RESTO DE EL PRECIO 1 CON LOS SIGUIENTES PRODUCTOS
                 If promo("P_4x3") = 0 Then
 
-                    contados6 += 1
+                    contados6 = 1
 
                     found2 = TablaUnitaria.Select("PRO_4x3='OK' AND P_4x3=0  AND IDMOTOR_4x3=" & row("IDMOTOR_4x3") & " AND SECUENCIA NOT IN (" & promo("secuencia") & ")")
 
