@@ -189,6 +189,7 @@ Partial Public Class VentaRapidaRetail
                 Limpiar()
                 Validar_Panel_Producto(False, 0)
             End If
+            frm.Dispose()
         End If
     End Sub
 
