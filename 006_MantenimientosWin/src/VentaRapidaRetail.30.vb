@@ -211,7 +211,7 @@ Partial Public Class VentaRapidaRetail
                     ' The outer Select was built before any partner was added to Ultimalista. Rows
                     ' already used as a second item in this promotion have to be skipped here
                     ' instead.
-                    If Ultimalista.IndexOf(x.Item("SECUENCIA")) <= 0 Then
+                    If ("," & Ultimalista & ",").IndexOf("," & x.Item("SECUENCIA") & ",") < 0 Then
                         Ultimalista = Ultimalista & "," & x.Item("SECUENCIA")
                         ' Candidates are every still-unused eligible row, before or after x. x is
                         ' already in Ultimalista, so it cannot pair with itself.
@@ -230,7 +230,7 @@ Partial Public Class VentaRapidaRetail
                             If ListaPromocion.PARAMETROS.FLAG_CATEGORIAS = "S" And ListaPromocion.PARAMETROS.FLAG_TEMPORADAS = "S" Then
                                 For Each z In ListaPromocion.CATEGORIASLINEAS
                                     If x("IDLINEA") = z.IDLINEA Then
-                                        If ListaPromocion.CARACTERISTICAS.Any(Function(b) b.IDCARACTERISTICA = y("codigo_caracteristica") And b.IDLINEA = y("IDLINEA")) Then
+                                        If ListaPromocion.CARACTERISTICAS.Any(Function(b) b.IDCARACTERISTICA = x("codigo_caracteristica") And b.IDLINEA = x("IDLINEA")) Then
                                             DscDesarrollado = True
                                             Exit For
                                         End If
@@ -361,6 +361,8 @@ Partial Public Class VentaRapidaRetail
                                     ' Each first item takes at most one partner. The flags are
                                     ' cleared first so the next x starts with no leftover match.
                                     Exit For
+                                Else
+                                    DscDesarrollado = False : DescuentoProm2 = False : Flag_Dscto_Asociados = False
                                 End If
                             Else
                                 DscDesarrollado = False : DescuentoProm2 = False : Flag_Dscto_Asociados = False
