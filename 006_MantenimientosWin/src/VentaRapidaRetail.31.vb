@@ -225,11 +225,11 @@ Partial Public Class VentaRapidaRetail
                     ' first pass left without a combo.
                     secuencia = 0
                     SUMATOTAL_PRO2 = 0
-                    ' A Select comparison with '' does not match DBNull. This pass therefore only
-                    ' sees rows whose glosa_descuento_2 holds an empty string. The array is a
+                    ' ISNULL maps DBNull to '', so this pass sees rows whose glosa_descuento_2 is
+                    ' DBNull or an empty string. The array is a
                     ' snapshot, so the check below still has to skip rows that were paired earlier
                     ' in this loop.
-                    For Each FILA As DataRow In TablaUnitariaCombo.Select("PRO2='SI' and glosa_descuento_2 =''")
+                    For Each FILA As DataRow In TablaUnitariaCombo.Select("PRO2='SI' and ISNULL(glosa_descuento_2,'') =''")
                         ENCONTRADO = False
                         If IIf(IsDBNull(FILA("glosa_descuento_2")), "", FILA("glosa_descuento_2")) = "" Then
 
@@ -248,7 +248,7 @@ Partial Public Class VentaRapidaRetail
                                     ' another unit of the same product, never FILA itself. This
                                     ' runs again for each entry, so rows paired in the meantime
                                     ' drop out.
-                                    For Each fila2 As DataRow In TablaUnitariaCombo.Select("PRO2='SI' and glosa_descuento_2 ='' AND CODIGO_PADRE='" & FILA("CODIGO_PADRE") & "' and secuencia<>" & FILA("secuencia"))
+                                    For Each fila2 As DataRow In TablaUnitariaCombo.Select("PRO2='SI' and ISNULL(glosa_descuento_2,'') ='' AND CODIGO_PADRE='" & FILA("CODIGO_PADRE") & "' and secuencia<>" & FILA("secuencia"))
                                         If IIf(IsDBNull(fila2("glosa_descuento_2")), "", fila2("glosa_descuento_2")) = "" Then
 
                                             ' For a same-product pair, the promotion must list
@@ -460,7 +460,7 @@ Partial Public Class VentaRapidaRetail
                     ' the first pass.
                     secuencia = 0
                     SUMATOTAL_PRO3 = 0
-                    ' As at 157, only rows whose glosa_descuento_3 is an empty string are
+                    ' Only rows whose glosa_descuento_3 is an empty string are
                     ' selected, not DBNull ones. The snapshot is re-checked below.
                     For Each FILA As DataRow In TablaUnitariaCombo.Select("PRO3='SI' and glosa_descuento_3='' ")
                         ENCONTRADO3 = False

@@ -211,11 +211,10 @@ Partial Public Class VentaRapidaRetailEC
                     Importe = Nothing
 
                     'NRO COMBO 1
-                    For Each dr1 As DataRow In TablaUnitariaCombo.Select("PRO2='SI' and glosa_descuento_2 =''")
-                        ' The filter glosa_descuento_2 = '' does not match rows whose glosa is
-                        ' DBNull, because comparisons with null are false in DataTable
-                        ' expressions. Those rows are not visited by this pass, and the same holds
-                        ' for the other second passes below. GrabaPromo2 is reset for each row so
+                    For Each dr1 As DataRow In TablaUnitariaCombo.Select("PRO2='SI' and ISNULL(glosa_descuento_2,'') =''")
+                        ' ISNULL maps a DBNull glosa to '', so this pass also visits those rows. The
+                        ' other second passes below compare with '' alone, which does not match
+                        ' DBNull. GrabaPromo2 is reset for each row so
                         ' that one applied bundle does not end the search for the next row.
                         GrabaPromo2 = False
 
@@ -233,7 +232,7 @@ Partial Public Class VentaRapidaRetailEC
                                     ' The filter already drops labelled rows. The secuencia
                                     ' condition keeps dr1 from pairing with itself, which depends
                                     ' on the numbering at the top being unique.
-                                    For Each dra As DataRow In TablaUnitariaCombo.Select("PRO2='SI' and glosa_descuento_2 ='' AND CODIGO_PADRE='" & dr1("CODIGO_PADRE") & "' and secuencia<>" & dr1("secuencia"))
+                                    For Each dra As DataRow In TablaUnitariaCombo.Select("PRO2='SI' and ISNULL(glosa_descuento_2,'') ='' AND CODIGO_PADRE='" & dr1("CODIGO_PADRE") & "' and secuencia<>" & dr1("secuencia"))
                                         If IIf(IsDBNull(dra("glosa_descuento_2")), "", dra("glosa_descuento_2")) = "" Then
                                             For Each dr3 As DataRow In TelviZo.BusinessEntities.General.PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=2 and IDMOTOR=" & _mp.IDMOTOR & " AND CODIGO_PRODUCTO='" & dra("CODIGO_PADRE") & "'  and SECUENCIA=" & dr2("SECUENCIA") & "  and PRODUCTO NOT IN (" & dr2("PRODUCTO") & ")")
                                                 If dra("CODIGO_PADRE") = dr3("CODIGO_PRODUCTO") Then
