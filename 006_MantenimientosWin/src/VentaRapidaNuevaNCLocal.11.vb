@@ -4,9 +4,9 @@ Partial Public Class VentaRapidaNuevaNCLocal
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub GridView2_CustomRowCellEdit(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs) Handles GridView2.CustomRowCellEdit
-        ' Read-only status follows the focused row's flag, not the row of the cell being set up;
-        ' only "S" locks it.
-        If GridView2.GetFocusedRowCellValue("flag_icbper") = "S" Then
+        ' Read-only status follows the flag of the row of the cell being set up; only "S" locks
+        ' it.
+        If GridView2.GetRowCellValue(e.RowHandle, "flag_icbper") = "S" Then
             e.RepositoryItem.ReadOnly = True
         Else
             e.RepositoryItem.ReadOnly = False

@@ -9,8 +9,8 @@ Partial Public Class VentaRapidaRetail
     End Sub
 
     Private Sub GridView2_CustomRowCellEdit(sender As Object, e As DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs) Handles GridView2.CustomRowCellEdit
-        ' The flag is read from the focused line, so the read-only state follows the current line.
-        If GridView2.GetFocusedRowCellValue("flag_icbper") = "S" Then
+        ' The flag is read from the line being drawn or edited, so the read-only state follows that line.
+        If GridView2.GetRowCellValue(e.RowHandle, "flag_icbper") = "S" Then
             e.RepositoryItem.ReadOnly = True
         Else
             ' Reset explicitly, or read-only left from a bag tax line stays on the editor.

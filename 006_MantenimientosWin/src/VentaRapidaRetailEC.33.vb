@@ -47,9 +47,9 @@ Partial Public Class VentaRapidaRetailEC
 
 
     Private Sub GridView2_CustomRowCellEdit(sender As Object, e As DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs) Handles GridView2.CustomRowCellEdit
-        ' Read-only is decided by the focused row's flag_icbper, so only a value of "S" there
-        ' locks the cell being edited; any other value unlocks it.
-        If GridView2.GetFocusedRowCellValue("flag_icbper") = "S" Then
+        ' Read-only is decided by the flag_icbper of the cell's own row, so only a value of "S"
+        ' there locks the cell; any other value unlocks it.
+        If GridView2.GetRowCellValue(e.RowHandle, "flag_icbper") = "S" Then
             e.RepositoryItem.ReadOnly = True
         Else
             e.RepositoryItem.ReadOnly = False
