@@ -255,6 +255,7 @@ Partial Public Class VentaRapidaRetail
 
                         If rgPagaCon.EditValue = "V" Then
                             Row.Item("porc_descuento") = 0
+                            Row.Item("porc_descuento1") = 0
                         Else
                             If porc_descuento_editado > 0 Then
                                 Row.Item("porc_descuento") = porc_descuento_editado

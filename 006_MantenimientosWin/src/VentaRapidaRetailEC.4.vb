@@ -182,6 +182,7 @@ Partial Public Class VentaRapidaRetailEC
                     If rgPagaCon.Visible = True Then
                         If rgPagaCon.EditValue = "V" Then
                             row("porc_descuento") = 0
+                            row("porc_descuento1") = 0
                         Else
                             If porc_descuento_editado > 0 Then
                                 ' This same list of promotion names appears three times here and
