@@ -69,7 +69,7 @@ Partial Public Class VentaRapidaRetail
                                             S_Total_Prendas_Vestir2 = Decimal.Round((dr("importe_total") * ((100 - drDG("Descuento")) / 100)), 2)
                                             S_Total_Prendas_Vestir = Decimal.Round((dr("importe_total") * ((100 - drDG("Descuento")) / 100)), 2)
                                         Else
-                                            S_Total_Prendas_Vestir += Decimal.Round((S_Total_Prendas_Vestir2 * ((100 - drDG("Descuento")) / 100)), 2)
+                                            S_Total_Prendas_Vestir = Decimal.Round((S_Total_Prendas_Vestir2 * ((100 - drDG("Descuento")) / 100)), 2)
                                             S_Total_Prendas_Vestir2 = Decimal.Round((S_Total_Prendas_Vestir2 * ((100 - drDG("Descuento")) / 100)), 2)
 
 
@@ -158,10 +158,10 @@ Partial Public Class VentaRapidaRetail
                         If cantidad_dsctos_en_todas_las_fila = 1 Then
                             txtDsctoPrecio.EditValue = S_Total - TIS_Descuento
                             If TIS_Descuento > 0 Then
-                                ' The ratio is rounded to two decimals before multiplying by 100,
-                                ' so the percentage comes out in whole points. 18 / 200 = 0.09
+                                ' The ratio is multiplied by 100 without rounding, so fractional
+                                ' percentages are kept. 18 / 200 = 0.09
                                 ' gives 9.
-                                txtDsctoPorc.EditValue = Decimal.Round(txtDsctoPrecio.EditValue / S_Total, 2) * 100
+                                txtDsctoPorc.EditValue = (txtDsctoPrecio.EditValue / S_Total) * 100
                             End If
 
                         Else

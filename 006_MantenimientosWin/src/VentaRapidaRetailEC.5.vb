@@ -152,9 +152,9 @@ Partial Public Class VentaRapidaRetailEC
                         If i = 1 Then
                             txtDsctoPrecio.EditValue = S_Total - V_Afecto_Dscto
                             If V_Afecto_Dscto > 0 Then
-                                ' The ratio is rounded to two decimals before scaling, so the
-                                ' percentage comes out in whole points: 15/200 = 0.075 gives 8.
-                                txtDsctoPorc.EditValue = Decimal.Round((txtDsctoPrecio.EditValue / S_Total), 2) * 100
+                                ' The ratio is scaled without rounding, so fractional
+                                ' percentages are kept: 15/200 = 0.075 gives 7.5.
+                                txtDsctoPorc.EditValue = (txtDsctoPrecio.EditValue / S_Total) * 100
                             End If
                         Else
                             txtDsctoPrecio.EditValue = S_Total - V_Inafecto_Dscto
