@@ -267,17 +267,17 @@ Partial Public Class VentaRapidaRetail
             If TBValesAutomaticos.Rows.Count > 0 Then
                 Dim fecini As Date
                 Dim fecfin As Date
+                Dim hayValeVigente As Boolean = False
 
-                ' Each pass overwrites fecini and fecfin, so only the last row's dates are kept
-                ' and the validity test below judges that row alone.
+                ' Each row is tested in turn; one row in date is enough to show the selector.
+                ' The caducidad day counts as valid until that day ends.
                 For Each r As DataRow In TBValesAutomaticos.Rows()
                     fecini = CDate(r.Item("fecha_emision_vale"))
                     fecfin = CDate(r.Item("fecha_caducidad_vale"))
+                    If fecini <= Date.Now And fecfin.Date >= Date.Today Then hayValeVigente = True
                 Next
 
-                ' Date.Now carries the time of day, so a caducidad value stored at midnight stops
-                ' matching as soon as that day begins.
-                If fecini <= Date.Now And fecfin >= Date.Now Then
+                If hayValeVigente Then
                     rgPagaCon.Visible = True
                     lblPagaCon.Visible = True
                     rgPagaCon.EditValue = "P"

@@ -357,16 +357,17 @@ Partial Public Class VentaRapidaRetailEC
             If TBValesAutomaticos.Rows.Count > 0 Then
                 Dim fecha_emision As Date
                 Dim fecha_caducidad As Date
+                Dim vale_vigente As Boolean = False
 
                 For Each v As DataRow In TBValesAutomaticos.Rows
                     fecha_emision = v.Item("fecha_emision_vale")
                     fecha_caducidad = v.Item("fecha_caducidad_vale")
+                    If fecha_emision <= Date.Now And fecha_caducidad.Date >= Date.Today Then vale_vigente = True
                 Next
 
-                ' This check runs after the loop, against the dates left in the two locals. The
-                ' window is inclusive at both ends and compares against the current time including
-                ' the time of day. Its result replaces whatever visibility was set above.
-                If fecha_emision <= Date.Now And fecha_caducidad >= Date.Now Then
+                ' One voucher in date is enough, and its caducidad day counts until it ends. The
+                ' result replaces whatever visibility was set above.
+                If vale_vigente Then
                     rgPagaCon.Visible = True
                     lblPagaCon.Visible = True
                     rgPagaCon.EditValue = "P"
