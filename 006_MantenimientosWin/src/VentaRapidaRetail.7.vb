@@ -27,6 +27,8 @@ Partial Public Class VentaRapidaRetail
             Dim anterior As System.Drawing.Image = peFoto.Image
             VGridControl1.DataSource = Producto_POS_BL.Listar_Todos("", Definiciones.eTipoBusqueda.None, "", "", 0, 0, Codigo_Producto, "")
 
+            peFoto.Image = Nothing
+
             ' The photo is chosen in this order: the product's own file, then the generic
             ' product's file, then the store logo. A path setting that is empty or just "\" counts
             ' as unset. The code is joined straight onto the path with no separator, so the
@@ -88,6 +90,7 @@ Partial Public Class VentaRapidaRetail
             dia.PromocionesManualesActivas = PromocionesActivas
             dia.ShowDialog()
             TBAnalizadoHD = dia.TBAnalizadoHD
+            dia.Dispose()
             ' Rows in the returned table mean a manual discount was authorized. Per-line editing
             ' is then allowed, while global discounts, agreements and promotions are reset and
             ' locked so they cannot stack with it.

@@ -7,12 +7,13 @@ Partial Class VentaRapidaRetailEC
         Try
             Dim anterior As System.Drawing.Image = peFoto.Image
             VGridControl1.DataSource = Producto_POS_BL.Listar_Todos("", Definiciones.eTipoBusqueda.Nada, "", "", Nothing, Nothing, Codigo_Producto, "")
+            peFoto.Image = Nothing
             ' Image lookup order is product photo, then generic photo, then store logo. A folder
             ' setting that is empty or just "\" counts as unset and skips that step.
             If Configuration.ConfigurationManager.AppSettings("ruta_productos_pos") = "" Or Configuration.ConfigurationManager.AppSettings("ruta_productos_pos") = "\" Then
                 If Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") = "" Or Configuration.ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") = "\" Then
-                    ' With no logo path configured, or the logo file missing, peFoto keeps
-                    ' whatever image it already showed.
+                    ' With no logo path configured, or the logo file missing, peFoto shows
+                    ' no image.
                     If Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                     ElseIf My.Computer.FileSystem.FileExists(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos")) = True Then
                         peFoto.Image = Image.FromFile(Configuration.ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
@@ -61,6 +62,7 @@ Partial Class VentaRapidaRetailEC
             ' The dialog's result table replaces the form's own table, so its row count decides
             ' the mode below.
             TBAnalizadoHD = f.TBAnalizadoHD
+            f.Dispose()
             ' Authorized rows unlock per-line percentage editing. Global discount, agreement and
             ' promotion are reset and disabled, so only the authorized discount applies.
             If TBAnalizadoHD.Rows.Count > 0 Then

@@ -269,13 +269,13 @@ Partial Public Class VentaRapidaRetailEdit
         Try
             Dim anterior As System.Drawing.Image = peFoto.Image
             VGridControl1.DataSource = Producto_BL.Listar_Todos(Codigo_Producto, eTipoBusqueda.Codigo, 0, 0, "", False, "", False, False, Nothing)
+            peFoto.Image = Nothing
 
             If ConfigurationManager.AppSettings("ruta_productos_pos") = "" Or ConfigurationManager.AppSettings("ruta_productos_pos") = "\" Then
                 If ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") = "" Or ConfigurationManager.AppSettings("ruta_imagenes_genericos_pos") = "\" Then
                     If ConfigurationManager.AppSettings("ruta_logocomercial_pos") = "" Then
                     Else
-                        ' When no candidate file exists, peFoto keeps the image from the
-                        ' previously selected product.
+                        ' When no candidate file exists, peFoto shows no image.
                         If My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_logocomercial_pos")) Then
                             peFoto.Image = Image.FromFile(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                         Else
