@@ -116,7 +116,7 @@ Partial Public Class VentaRapidaRetail
 
         ' The birthday is stored as DDMM text. Null, empty, placeholder or values of three
         ' characters or fewer leave dia empty, and every birthday step below is then skipped.
-        If IsDBNull(busGeneral.Tabla.Rows(0)("cumpleanio")) Or busGeneral.Tabla.Rows(0)("cumpleanio") = "000" Or busGeneral.Tabla.Rows(0)("cumpleanio") = "0000" Or busGeneral.Tabla.Rows(0)("cumpleanio") = Nothing Or busGeneral.Tabla.Rows(0)("cumpleanio") = "" Or busGeneral.Tabla.Rows(0)("cumpleanio").ToString.Length <= 3 Then
+        If IsDBNull(busGeneral.Tabla.Rows(0)("cumpleanio")) OrElse busGeneral.Tabla.Rows(0)("cumpleanio") = "000" OrElse busGeneral.Tabla.Rows(0)("cumpleanio") = "0000" OrElse busGeneral.Tabla.Rows(0)("cumpleanio") = Nothing OrElse busGeneral.Tabla.Rows(0)("cumpleanio") = "" OrElse busGeneral.Tabla.Rows(0)("cumpleanio").ToString.Length <= 3 Then
 
             dia = "01/01/1900"
             dia = ""
@@ -242,7 +242,7 @@ Partial Public Class VentaRapidaRetail
 
                 ' An end date of 01/01/1900 means the promotion has no end date. Otherwise the
                 ' promotion counts as expired after 23:59 on its end date.
-                If item.FECHA_FIN <> CDate("01/01/1900") Then
+                If item.FECHA_FIN <> CDate("01/01/1900") AndAlso item.ESTADO = True Then
                     If item.TIPO_PROMOCION = "Descuento Global" AndAlso item.CANTIDAD_TICKET_MAXIMO > 0 And item.PARAMETROS.FLAG_DNI = "S" And DateTime.Now > item.FECHA_FIN.Date.AddHours(23).AddMinutes(59) Then
                         item.ESTADO = False
                         EstadoCantidadMaximaTicket = False

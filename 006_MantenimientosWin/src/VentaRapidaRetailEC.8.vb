@@ -105,7 +105,7 @@ Partial Public Class VentaRapidaRetailEC
         ' cumpleanio holds day then month as digits. Null, blank or three-character values count
         ' as no birthday. fecha_nacimiento then ends up "", which turns off the greeting, the
         ' birthday offer and the birthday promotions below.
-        If IsDBNull(busGeneral.Tabla.Rows(0)("cumpleanio")) OrElse busGeneral.Tabla.Rows(0)("cumpleanio") = "000" Or busGeneral.Tabla.Rows(0)("cumpleanio") = "0000" Or busGeneral.Tabla.Rows(0)("cumpleanio") = Nothing Or busGeneral.Tabla.Rows(0)("cumpleanio") = "" Or busGeneral.Tabla.Rows(0)("cumpleanio").ToString().Length <= 3 Then
+        If IsDBNull(busGeneral.Tabla.Rows(0)("cumpleanio")) OrElse busGeneral.Tabla.Rows(0)("cumpleanio") = "000" OrElse busGeneral.Tabla.Rows(0)("cumpleanio") = "0000" OrElse busGeneral.Tabla.Rows(0)("cumpleanio") = Nothing OrElse busGeneral.Tabla.Rows(0)("cumpleanio") = "" OrElse busGeneral.Tabla.Rows(0)("cumpleanio").ToString().Length <= 3 Then
 
             fecha_nacimiento = "01/01/1900"
             fecha_nacimiento = ""
