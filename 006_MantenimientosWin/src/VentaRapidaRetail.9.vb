@@ -105,7 +105,7 @@ Partial Public Class VentaRapidaRetail
         Try
             ' Staff pricing applies only when the searcher's first row has a dni that is neither
             ' zero nor blank.
-            If Not Trim(busGeneral.Tabla.Rows(0)("dni")) = 0 And Not Trim(busGeneral.Tabla.Rows(0)("dni")) = "" Then
+            If Not Trim(busGeneral.Tabla.Rows(0)("dni")) = "" AndAlso Not Trim(busGeneral.Tabla.Rows(0)("dni")) = 0 Then
                 Dim Auxiliar As New Auxiliar_BE
                 Personal_Codigo = Auxiliar_BL.Obtener_Codigo_Auxiliar("01", "", Trim(busGeneral.Tabla.Rows(0)("dni")), "", False)
 
@@ -211,7 +211,6 @@ Partial Public Class VentaRapidaRetail
     Public Sub Bus_Producto()
 
         codigo_amarre = ""
-        TablaGlobal.Clear()
 
         stockInicial = busGeneral.Tabla.Rows(0)("Stock")
         codigo_amarre = busGeneral.Tabla.Rows(0)("codigo_amarre")
@@ -308,6 +307,7 @@ Partial Public Class VentaRapidaRetail
         Actualizar(busGeneral.Codigo)
         ' The global discount list is rebuilt from the agreement copy only when a new line is
         ' added.
+        TablaGlobal.Clear()
         TablaGlobal = TablaGlobalConvenio.Copy()
         Dim row3 As DataRow = TablaGlobal.NewRow()
         row3("idmotor") = 0

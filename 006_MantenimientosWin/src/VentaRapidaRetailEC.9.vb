@@ -200,7 +200,6 @@ Partial Public Class VentaRapidaRetailEC
     End Function
 
     Public Sub Bus_Producto()
-        TablaGlobal.Clear()
         codigo_amarre = ""
         stockInicial = busGeneral.Tabla.Rows(0).Item("Stock")
         codigo_amarre = busGeneral.Tabla.Rows(0).Item("codigo_amarre")
