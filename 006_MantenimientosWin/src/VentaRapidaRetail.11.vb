@@ -49,34 +49,34 @@ Partial Public Class VentaRapidaRetail
         Fila("P_4") = 0.0
         Fila("P2DO") = 0.0
 
-        ' Only idmotor and glosa for the NxM offers come from the lookup, each defaulting to 0
+        ' Only idmotor and glosa for the NxM offers come from the lookup, defaulting to 0 and ""
         ' when Nothing. Their percentage and amount columns are always zeroed.
         Fila("idmotor_2x1") = IIf(IsNothing(_Descuento.idmotor_2x1) = True, 0, _Descuento.idmotor_2x1)
         Fila("proc_descuento_2x1") = 0.0
         Fila("descuento_2x1") = 0.0
-        Fila("glosa_descuento_2x1") = IIf(IsNothing(_Descuento.glosa_descuento_2x1) = True, 0, _Descuento.glosa_descuento_2x1)
+        Fila("glosa_descuento_2x1") = IIf(IsNothing(_Descuento.glosa_descuento_2x1) = True, "", _Descuento.glosa_descuento_2x1)
         Fila("idmotor_3x1") = IIf(IsNothing(_Descuento.idmotor_3x1) = True, 0, _Descuento.idmotor_3x1)
         Fila("proc_descuento_3x1") = 0.0
         Fila("descuento_3x1") = 0.0
-        Fila("glosa_descuento_3x1") = IIf(IsNothing(_Descuento.glosa_descuento_3x1) = True, 0, _Descuento.glosa_descuento_3x1)
+        Fila("glosa_descuento_3x1") = IIf(IsNothing(_Descuento.glosa_descuento_3x1) = True, "", _Descuento.glosa_descuento_3x1)
         Fila("idmotor_4x1") = IIf(IsNothing(_Descuento.idmotor_4x1) = True, 0, _Descuento.idmotor_4x1)
         Fila("proc_descuento_4x1") = 0.0
         Fila("descuento_4x1") = 0.0
-        Fila("glosa_descuento_4x1") = IIf(IsNothing(_Descuento.glosa_descuento_4x1) = True, 0, _Descuento.glosa_descuento_4x1)
+        Fila("glosa_descuento_4x1") = IIf(IsNothing(_Descuento.glosa_descuento_4x1) = True, "", _Descuento.glosa_descuento_4x1)
 
         Fila("idmotor_3x2") = IIf(IsNothing(_Descuento.idmotor_3x2) = True, 0, _Descuento.idmotor_3x2)
         Fila("proc_descuento_3x2") = 0.0
         Fila("descuento_3x2") = 0.0
-        Fila("glosa_descuento_3x2") = IIf(IsNothing(_Descuento.glosa_descuento_3x2) = True, 0, _Descuento.glosa_descuento_3x2)
+        Fila("glosa_descuento_3x2") = IIf(IsNothing(_Descuento.glosa_descuento_3x2) = True, "", _Descuento.glosa_descuento_3x2)
         Fila("idmotor_4x2") = IIf(IsNothing(_Descuento.idmotor_4x2) = True, 0, _Descuento.idmotor_4x2)
         Fila("proc_descuento_4x2") = 0.0
         Fila("descuento_4x2") = 0.0
-        Fila("glosa_descuento_4x2") = IIf(IsNothing(_Descuento.glosa_descuento_4x2) = True, 0, _Descuento.glosa_descuento_4x2)
+        Fila("glosa_descuento_4x2") = IIf(IsNothing(_Descuento.glosa_descuento_4x2) = True, "", _Descuento.glosa_descuento_4x2)
 
         Fila("idmotor_4x3") = IIf(IsNothing(_Descuento.idmotor_4x3) = True, 0, _Descuento.idmotor_4x3)
         Fila("proc_descuento_4x3") = 0.0
         Fila("descuento_4x3") = 0.0
-        Fila("glosa_descuento_4x3") = IIf(IsNothing(_Descuento.glosa_descuento_4x3) = True, 0, _Descuento.glosa_descuento_4x3)
+        Fila("glosa_descuento_4x3") = IIf(IsNothing(_Descuento.glosa_descuento_4x3) = True, "", _Descuento.glosa_descuento_4x3)
 
         ' The 2, 3, 4 and 2DO groups ignore the lookup and are fully reset.
         Fila("idmotor_2") = 0

@@ -51,30 +51,30 @@ Partial Class VentaRapidaRetailEC : Inherits DevExpress.XtraEditors.XtraForm
 
         Fila("idmotor_2x1") = IIf(IsNothing(desc.idmotor_2x1), 0, desc.idmotor_2x1)
         ' For each multi-buy, the percentage and amount are always zeroed. Only the motor id and
-        ' description carry over from desc, with 0 when missing.
+        ' description carry over from desc, with 0 or an empty description when missing.
         Fila("proc_descuento_2x1") = 0.0
         Fila("descuento_2x1") = 0.0
-        Fila("glosa_descuento_2x1") = IIf(IsNothing(desc.glosa_descuento_2x1), 0, desc.glosa_descuento_2x1)
+        Fila("glosa_descuento_2x1") = IIf(IsNothing(desc.glosa_descuento_2x1), "", desc.glosa_descuento_2x1)
         Fila("idmotor_3x1") = IIf(IsNothing(desc.idmotor_3x1), 0, desc.idmotor_3x1)
         Fila("proc_descuento_3x1") = 0.0
         Fila("descuento_3x1") = 0.0
-        Fila("glosa_descuento_3x1") = IIf(IsNothing(desc.glosa_descuento_3x1), 0, desc.glosa_descuento_3x1)
+        Fila("glosa_descuento_3x1") = IIf(IsNothing(desc.glosa_descuento_3x1), "", desc.glosa_descuento_3x1)
         Fila("idmotor_4x1") = IIf(IsNothing(desc.idmotor_4x1), 0, desc.idmotor_4x1)
         Fila("proc_descuento_4x1") = 0.0
         Fila("descuento_4x1") = 0.0
-        Fila("glosa_descuento_4x1") = IIf(IsNothing(desc.glosa_descuento_4x1), 0, desc.glosa_descuento_4x1)
+        Fila("glosa_descuento_4x1") = IIf(IsNothing(desc.glosa_descuento_4x1), "", desc.glosa_descuento_4x1)
         Fila("idmotor_3x2") = IIf(IsNothing(desc.idmotor_3x2), 0, desc.idmotor_3x2)
         Fila("proc_descuento_3x2") = 0.0
         Fila("descuento_3x2") = 0.0
-        Fila("glosa_descuento_3x2") = IIf(IsNothing(desc.glosa_descuento_3x2), 0, desc.glosa_descuento_3x2)
+        Fila("glosa_descuento_3x2") = IIf(IsNothing(desc.glosa_descuento_3x2), "", desc.glosa_descuento_3x2)
         Fila("idmotor_4x2") = IIf(IsNothing(desc.idmotor_4x2), 0, desc.idmotor_4x2)
         Fila("proc_descuento_4x2") = 0.0
         Fila("descuento_4x2") = 0.0
-        Fila("glosa_descuento_4x2") = IIf(IsNothing(desc.glosa_descuento_4x2), 0, desc.glosa_descuento_4x2)
+        Fila("glosa_descuento_4x2") = IIf(IsNothing(desc.glosa_descuento_4x2), "", desc.glosa_descuento_4x2)
         Fila("idmotor_4x3") = IIf(IsNothing(desc.idmotor_4x3), 0, desc.idmotor_4x3)
         Fila("proc_descuento_4x3") = 0.0
         Fila("descuento_4x3") = 0.0
-        Fila("glosa_descuento_4x3") = IIf(IsNothing(desc.glosa_descuento_4x3), 0, desc.glosa_descuento_4x3)
+        Fila("glosa_descuento_4x3") = IIf(IsNothing(desc.glosa_descuento_4x3), "", desc.glosa_descuento_4x3)
 
         ' Single-quantity, second-unit and group promotions take nothing from desc and are fully
         ' cleared.
