@@ -106,6 +106,7 @@ Partial Public Class VentaRapidaRetail
         Else
             Validar_Panel_Producto(False, 0)
         End If
+        Msg.Dispose()
     End Sub
 
     Public Sub Separacion_Grabar_Cabecera(ByVal Cod_Doc As String)
@@ -184,6 +185,7 @@ Partial Public Class VentaRapidaRetail
                             Separacion_Imprimir_Ticket(Resultado, False)
                         End If
                     End If
+                    Msg.Dispose()
                 Else
                     Separacion_Imprimir_Ticket(Resultado, True)
                 End If

@@ -110,6 +110,7 @@ Partial Public Class VentaRapidaRetailEC
         Else
             Validar_Panel_Producto(False, 0)
         End If
+        frm.Dispose()
 
     End Sub
 
@@ -187,6 +188,7 @@ Partial Public Class VentaRapidaRetailEC
                             Separacion_Imprimir_Ticket(NumDoc, False)
                         End If
                     End If
+                    frm.Dispose()
                 Else
                     Separacion_Imprimir_Ticket(NumDoc, True)
                 End If
