@@ -417,6 +417,7 @@ Partial Public Class VentaRapidaRetail
             '########## GRABAR COMO FORZADO PARA EL CASO DE PROMOCIÓN CRUZADA
             Dim i_promocion_cruzada As Boolean = False
             Dim nomPromoC As String = ""
+            Dim indicePromocion As Integer = 0
 
             If flag_promocion_cruzada Then
 
@@ -443,39 +444,40 @@ Partial Public Class VentaRapidaRetail
                     Else
                         Dim imp_minimo As Decimal = 0
                         Dim nombre_promocion As String = ""
+                        importe_promocion = 0
 
                         For Each row As DataRow In TBPromocionesCruzadas.Rows
 
-                            ' importe_promocion adds up line totals whose category matches each
-                            ' cross promotion row. The decision after the loop uses the minimum
-                            ' and name of the last row read, and the amount after the price
-                            ' discount. That decision overrides whatever the loop set.
+                            ' importe_fila adds up the line totals of any category of this row's
+                            ' cross promotion. The first promotion won, after the price
+                            ' discount, gives the amount, minimum and name used below.
+                            Dim importe_fila As Decimal = 0
                             For Each rowd As DataRow In Tabla.Rows
 
-                                If row("idcategoria") = rowd("idcategoria") Then
-                                    importe_promocion += rowd("importe_total")
+                                If TBPromocionesCruzadas.Select("idpromocion_cruzada = " & row("idpromocion_cruzada") & " AND idcategoria = " & rowd("idcategoria")).Length > 0 Then
+                                    importe_fila += rowd("importe_total")
                                 End If
 
                             Next
 
 
-
-                            imp_minimo = row("importe_minimo")
-                            nombre_promocion = row("nom_promocion")
-
-
                             ' Any row in TBPromocionesCruzadasClientes blocks the promotion,
                             ' whatever the amount.
-                            If importe_promocion >= row("importe_minimo") And TBPromocionesCruzadasClientes.Rows.Count = 0 Then
+                            If importe_fila - txtDsctoPrecio.EditValue >= row("importe_minimo") And TBPromocionesCruzadasClientes.Rows.Count = 0 Then
+                                importe_promocion = importe_fila
+                                imp_minimo = row("importe_minimo")
+                                nombre_promocion = row("nom_promocion")
+                                indicePromocion = TBPromocionesCruzadas.Rows.IndexOf(row)
                                 i_promocion_cruzada = True
                                 nroPromocionesCruzadas = 1
                                 nomPromoC = row("nom_promocion")
+                                Exit For
                             End If
                         Next
 
                         importe_promocion -= txtDsctoPrecio.EditValue
 
-                        If importe_promocion >= imp_minimo And TBPromocionesCruzadasClientes.Rows.Count = 0 Then
+                        If i_promocion_cruzada Then
 
                             'primercaso solo puede haber 01 y debe superar el valor mínimo
                             i_promocion_cruzada = True
@@ -665,7 +667,7 @@ Partial Public Class VentaRapidaRetail
                     End If
                 End If
 
-                ' nroPromocionesCruzadas is 0 or 1 here. Every field is read from the first cross
+                ' nroPromocionesCruzadas is 0 or 1 here. Every field is read from the won cross
                 ' promotion row.
                 If nroPromocionesCruzadas > 0 Then
 
@@ -674,24 +676,24 @@ Partial Public Class VentaRapidaRetail
                         Dim obj_PromoCruzada_BL As New PromocionesCruzadas_BL
                         Dim obj_PromoCruzada_BE As New PromocionesCruzadas_BE
 
-                        obj_PromoCruzada_BE.idpromocion_cruzada = TBPromocionesCruzadas.Rows(0)("idpromocion_cruzada")
+                        obj_PromoCruzada_BE.idpromocion_cruzada = TBPromocionesCruzadas.Rows(indicePromocion)("idpromocion_cruzada")
                         obj_PromoCruzada_BE.idPersona = Aux_Codigo
                         obj_PromoCruzada_BE.idTransaccion = ID
                         obj_PromoCruzada_BE.idSucursal = System.Configuration.ConfigurationManager.AppSettings("idsucursal")
                         obj_PromoCruzada_BE.Fecha_Compra = BE.Fecha.Date
                         obj_PromoCruzada_BE.Importe = importe_promocion
-                        obj_PromoCruzada_BE.importe_vale = TBPromocionesCruzadas.Rows(0)("importe_vale")
-                        obj_PromoCruzada_BE.idmotivo_vale = TBPromocionesCruzadas.Rows(0)("idmotivo_vale")
-                        obj_PromoCruzada_BE.vigencia_inicio = TBPromocionesCruzadas.Rows(0)("vigencia_inicio")
-                        obj_PromoCruzada_BE.vigencia_fin = TBPromocionesCruzadas.Rows(0)("vigencia_fin")
-                        obj_PromoCruzada_BE.porc_vale = TBPromocionesCruzadas.Rows(0)("porc_vale")
+                        obj_PromoCruzada_BE.importe_vale = TBPromocionesCruzadas.Rows(indicePromocion)("importe_vale")
+                        obj_PromoCruzada_BE.idmotivo_vale = TBPromocionesCruzadas.Rows(indicePromocion)("idmotivo_vale")
+                        obj_PromoCruzada_BE.vigencia_inicio = TBPromocionesCruzadas.Rows(indicePromocion)("vigencia_inicio")
+                        obj_PromoCruzada_BE.vigencia_fin = TBPromocionesCruzadas.Rows(indicePromocion)("vigencia_fin")
+                        obj_PromoCruzada_BE.porc_vale = TBPromocionesCruzadas.Rows(indicePromocion)("porc_vale")
                         importe_vale_pc = obj_PromoCruzada_BE.importe_vale
                         porc_vale_pc = obj_PromoCruzada_BE.porc_vale
 
                         Dim iResultado_PomoCruzada As Boolean = obj_PromoCruzada_BL.nuevoCliente(obj_PromoCruzada_BE)
 
                         'GENERAR EL VALE
-                        If TBPromocionesCruzadas.Rows(0)("flag_genera_vale") = "S" Then
+                        If TBPromocionesCruzadas.Rows(indicePromocion)("flag_genera_vale") = "S" Then
                             Grabar_Vale_PC(obj_PromoCruzada_BE.idmotivo_vale,
                                            obj_PromoCruzada_BE.vigencia_inicio, obj_PromoCruzada_BE.vigencia_fin, obj_PromoCruzada_BE.idpromocion_cruzada)
 

@@ -385,6 +385,7 @@ Partial Public Class VentaRapidaRetailEC
 
             Dim flag_encontro_promocion_cruzada As Boolean
             Dim nombre_promocion As String
+            Dim indicePromocion As Integer = 0
             flag_encontro_promocion_cruzada = False
             nombre_promocion = ""
 
@@ -409,33 +410,36 @@ Partial Public Class VentaRapidaRetailEC
                     Else
                         Dim importe_minimo As Decimal = 0
                         Dim nombrePromo As String = ""
-                        ' importe_promocion is form-level and is only added to here, never
-                        ' reset in this method. It sums matching category lines across every
-                        ' promotion row.
+                        ' importe_promocion is form-level. It is reset here and then takes the
+                        ' lines of any category of the first promotion that is won.
+                        importe_promocion = 0
                         For Each fila As DataRow In TBPromocionesCruzadas.Rows
+                            Dim importe_fila As Decimal = 0
                             For Each fila2 As DataRow In Tabla.Rows
-                                If fila("idcategoria") = fila2("idcategoria") Then
-                                    importe_promocion = importe_promocion + fila2("importe_total")
+                                If TBPromocionesCruzadas.Select("idpromocion_cruzada = " & fila("idpromocion_cruzada") & " AND idcategoria = " & fila2("idcategoria")).Length > 0 Then
+                                    importe_fila = importe_fila + fila2("importe_total")
                                 End If
                             Next
-                            importe_minimo = fila("importe_minimo")
-                            nombrePromo = fila("nom_promocion")
                             ' Any row in TBPromocionesCruzadasClientes blocks the promotion.
-                            If importe_promocion >= fila("importe_minimo") And TBPromocionesCruzadasClientes.Rows.Count = 0 Then
+                            If importe_fila - txtDsctoPrecio.EditValue >= fila("importe_minimo") And TBPromocionesCruzadasClientes.Rows.Count = 0 Then
+                                importe_promocion = importe_fila
+                                importe_minimo = fila("importe_minimo")
+                                nombrePromo = fila("nom_promocion")
+                                indicePromocion = TBPromocionesCruzadas.Rows.IndexOf(fila)
 
                                 flag_encontro_promocion_cruzada = True
 
                                 nroPromocionesCruzadas = 1
                                 nombre_promocion = fila("nom_promocion")
+                                Exit For
                             End If
 
                         Next
-                        ' The check after the loop replaces whatever the loop set. It tests
-                        ' the accumulated amount, minus the price discount, against the last
-                        ' row's minimum and name.
+                        ' The check after the loop uses the won row's amount, minus the price
+                        ' discount, with that row's minimum and name.
                         importe_promocion = importe_promocion - txtDsctoPrecio.EditValue
 
-                        If importe_promocion >= importe_minimo And TBPromocionesCruzadasClientes.Rows.Count = 0 Then
+                        If flag_encontro_promocion_cruzada Then
                             flag_encontro_promocion_cruzada = True
                             nroPromocionesCruzadas = 1
                             nombre_promocion = nombrePromo
@@ -603,26 +607,26 @@ Partial Public Class VentaRapidaRetailEC
                     End If
                     If nroPromocionesCruzadas > 0 Then
 
-                        ' Every pass reads row 0 of TBPromocionesCruzadas. This method only
-                        ' ever sets the count to 0 or 1.
+                        ' Every pass reads the won row of TBPromocionesCruzadas. This method
+                        ' only ever sets the count to 0 or 1.
                         For item As Integer = 1 To nroPromocionesCruzadas
                             Dim promo As PromocionesCruzadas_BL = New PromocionesCruzadas_BL
                             Dim promocion As New PromocionesCruzadas_BE
-                            promocion.idpromocion_cruzada = TBPromocionesCruzadas.Rows(0)("idpromocion_cruzada")
+                            promocion.idpromocion_cruzada = TBPromocionesCruzadas.Rows(indicePromocion)("idpromocion_cruzada")
                             promocion.idPersona = Aux_Codigo
                             promocion.idTransaccion = ID
                             promocion.idSucursal = ConfigurationManager.AppSettings("idsucursal")
                             promocion.Fecha_Compra = BE.Fecha.Date
                             promocion.Importe = importe_promocion
-                            promocion.importe_vale = TBPromocionesCruzadas.Rows(0)("importe_vale")
-                            promocion.idmotivo_vale = TBPromocionesCruzadas.Rows(0)("idmotivo_vale")
-                            promocion.vigencia_inicio = TBPromocionesCruzadas.Rows(0)("vigencia_inicio")
-                            promocion.vigencia_fin = TBPromocionesCruzadas.Rows(0)("vigencia_fin")
-                            promocion.porc_vale = TBPromocionesCruzadas.Rows(0)("porc_vale")
+                            promocion.importe_vale = TBPromocionesCruzadas.Rows(indicePromocion)("importe_vale")
+                            promocion.idmotivo_vale = TBPromocionesCruzadas.Rows(indicePromocion)("idmotivo_vale")
+                            promocion.vigencia_inicio = TBPromocionesCruzadas.Rows(indicePromocion)("vigencia_inicio")
+                            promocion.vigencia_fin = TBPromocionesCruzadas.Rows(indicePromocion)("vigencia_fin")
+                            promocion.porc_vale = TBPromocionesCruzadas.Rows(indicePromocion)("porc_vale")
                             importe_vale_pc = promocion.importe_vale
                             porc_vale_pc = promocion.porc_vale
                             Dim flag_existe As Boolean = promo.nuevoCliente(promocion)
-                            If TBPromocionesCruzadas.Rows(0)("flag_genera_vale") = "S" Then
+                            If TBPromocionesCruzadas.Rows(indicePromocion)("flag_genera_vale") = "S" Then
                                 Grabar_Vale_PC(promocion.idmotivo_vale,
                                                promocion.vigencia_inicio,
                                                promocion.vigencia_fin,
