@@ -443,7 +443,11 @@ Partial Public Class VentaRapidaRetailEC
             Else
                 p = My.Computer.FileSystem.FileExists(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
                 If p = True Then
+                    Dim logoAnterior As Image = peFoto.Image
                     peFoto.Image = Image.FromFile(ConfigurationManager.AppSettings("ruta_logocomercial_pos"))
+                    If logoAnterior IsNot Nothing Then
+                        logoAnterior.Dispose()
+                    End If
                 Else
 
                 End If
@@ -543,8 +547,8 @@ Partial Public Class VentaRapidaRetailEC
         If Validar() = True Then
 
             Dim frm As New FacturaBoletaDocManual
-            frm.ShowDialog()
             frm.TBTarjeta = TBTarjeta.Copy()
+            frm.ShowDialog()
 
             ' Tag "1" means a type was chosen; any other close resets the product panel and does
             ' nothing else.
