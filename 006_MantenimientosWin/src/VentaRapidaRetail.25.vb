@@ -298,8 +298,8 @@ Partial Public Class VentaRapidaRetail
                     If Validar_Documento(ConfigurationManager.AppSettings("doc_ticket_factura")) = True Then
                         Grabar_Documento_Venta(False)
                     End If
-                ElseIf Cod_Doc = ConfigurationManager.AppSettings("codigo_notaventa") Then
-                    If Validar_Documento(ConfigurationManager.AppSettings("codigo_notaventa")) = True Then
+                ElseIf Cod_Doc = ConfigurationManager.AppSettings("doc_notaventa") Then
+                    If Validar_Documento(ConfigurationManager.AppSettings("doc_notaventa")) = True Then
                         Grabar_Documento_Venta(False)
                     End If
                 End If

@@ -29,8 +29,8 @@ Partial Public Class VentaRapidaRetailEC
             formulario.ShowDialog()
 
             Dim Formularioregis As New FacturaBoletaDocManual
-            Formularioregis.ShowDialog()
             Formularioregis.TBTarjeta = TBTarjeta.Copy
+            Formularioregis.ShowDialog()
             ' Tag "1" means a document type was chosen. Otherwise the screen is cleared and the
             ' product panel closed.
             If Formularioregis.Tag = "1" Then
@@ -263,7 +263,10 @@ Partial Public Class VentaRapidaRetailEC
 
             ' Unlike Forma_Pago_Venta, Tabla_FPV is not cleared here. The concession line is
             ' appended after any rows already present: an empty table gives movimiento 1, and two
-            ' existing rows give 3.
+            ' existing rows give 3. A concession line left from an earlier attempt is removed first.
+            For Each filaPrevia As DataRow In Tabla_FPV.Select("codigo_forma_pagoventa = '014'")
+                Tabla_FPV.Rows.Remove(filaPrevia)
+            Next
             Dim FilaFPV As DataRow = Tabla_FPV.NewRow
 
             FilaFPV("movimiento") = Tabla_FPV.Rows.Count + 1
@@ -351,8 +354,8 @@ Partial Public Class VentaRapidaRetailEC
                         Call Grabar_Documento_Venta(False)
                     End If
 
-                ElseIf Cod_Doc = ConfigurationManager.AppSettings("codigo_notaventa") Then
-                    validador = Validar_Documento(ConfigurationManager.AppSettings("codigo_notaventa"))
+                ElseIf Cod_Doc = ConfigurationManager.AppSettings("doc_notaventa") Then
+                    validador = Validar_Documento(ConfigurationManager.AppSettings("doc_notaventa"))
                     If validador = True Then
                         Call Grabar_Documento_Venta(False)
                     End If
