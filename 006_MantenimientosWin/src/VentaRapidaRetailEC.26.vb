@@ -175,6 +175,10 @@ Partial Public Class VentaRapidaRetailEC
             Exit Sub
         End If
 
+        If Not btnVale.Checked Then
+            Exit Sub
+        End If
+
         ' Unchecks the other toolbar check items so only one of them is active at a time.
         If btnVale.Checked Then
             btnProducto.Checked = False
