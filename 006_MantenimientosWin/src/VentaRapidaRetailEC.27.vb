@@ -335,6 +335,7 @@ Partial Public Class VentaRapidaRetailEC
             ' Tabla and TablaUnitariaSinPromocion now refer to the same table, so the loop below
             ' changes the collected rows in place.
             Tabla = TablaUnitariaSinPromocion
+            Dim filasReagrupadas As New System.Collections.Generic.List(Of DataRow)
             cantidades = 0
             cantidadesT = 0
             For Each _filasAgrupada As DataRow In TablaAgrupada.Rows
@@ -354,6 +355,7 @@ Partial Public Class VentaRapidaRetailEC
                 For Each _filas As DataRow In Tabla.Rows
                     If _filasAgrupada("codigo_producto") = _filas("codigo_producto") Then
                         _filas("cantidad") = cantidades
+                        filasReagrupadas.Add(_filas)
                         _filas("idmotor") = _filasAgrupada("idmotor")
                         _filas("porc_descuento1") = _filasAgrupada("porc_descuento1")
                         _filas("porc_descuento2") = _filasAgrupada("porc_descuento2")
@@ -375,16 +377,16 @@ Partial Public Class VentaRapidaRetailEC
                 Next
             Next
             TablaUnitariaSinPromocion = Tabla
-            ' Only rows with a non-empty glosa_descuento reach TablaTotal. These are promoted rows
-            ' from TablaUnitaria and regrouped rows that took a label from TablaAgrupada. A
-            ' promoted row whose promotion label is empty is left out too.
+            ' Only promoted rows with a non-empty glosa_descuento and the regrouped rows reach
+            ' TablaTotal. A regrouped row is kept even when its label from TablaAgrupada is empty.
+            ' A promoted row whose promotion label is empty is left out.
             For Each _Filas As DataRow In TablaUnitaria.Rows
                 If _Filas.Item("glosa_descuento") <> "" Then
                     TablaTotal.ImportRow(_Filas)
                 End If
             Next
             For Each _Filas As DataRow In TablaUnitariaSinPromocion.Rows
-                If _Filas.Item("glosa_descuento") <> "" Then
+                If _Filas.Item("glosa_descuento") <> "" OrElse filasReagrupadas.Contains(_Filas) Then
                     TablaTotal.ImportRow(_Filas)
                 End If
             Next
