@@ -93,7 +93,7 @@ Partial Public Class VentaRapidaRetailEC
                 ' filasModificadas is a snapshot taken before any grouping. This live check skips
                 ' units that were already taken as a partner earlier in the loop.
                 If r("P_2x1") = 0 Then
-                    cont2X1 = cont2X1 + 1
+                    cont2X1 = 1
                     ' r still has P_2X1 = 0 at this point, so excluding its own secuencia is what
                     ' keeps r from pairing with itself.
                     For Each rr As DataRow In TablaUnitaria.Select("PRO_2x1='OK' AND P_2X1=0  AND IDMOTOR_2X1=" & m("IDMOTOR_2X1") & " AND SECUENCIA NOT IN (" & r("secuencia") & ")")
@@ -144,7 +144,7 @@ Partial Public Class VentaRapidaRetailEC
             Dim SumaPrecios3x1, PrecioCombo3x1 As Decimal
             For Each r3 As DataRow In filasModificadas3
                 If r3("P_3x1") = 0 Then
-                    cont3X1 = cont3X1 + 1
+                    cont3X1 = 1
                     For Each r3Condition As DataRow In TablaUnitaria.Select("PRO_3x1='OK' AND P_3X1=0  AND IDMOTOR_3X1=" & m("IDMOTOR_3X1") & " AND SECUENCIA NOT IN (" & r3("secuencia") & ")")
                         cont3X1 = cont3X1 + 1
                         ' This filter excludes both r3 and r3Condition, so the three units in a
@@ -194,7 +194,7 @@ Partial Public Class VentaRapidaRetailEC
             Dim SumaPrecios4x1, PrecioCombo4x1 As Decimal
             For Each r4x1 As DataRow In filasModificadas4x1
                 If r4x1("P_4x1") = 0 Then
-                    cont4X1 = cont4X1 + 1
+                    cont4X1 = 1
                     For Each r4x1Condition1 As DataRow In TablaUnitaria.Select("PRO_4x1='OK' AND P_4x1=0  AND IDMOTOR_4x1=" & m("IDMOTOR_4x1") & " AND SECUENCIA NOT IN (" & r4x1("secuencia") & ")")
                         cont4X1 = cont4X1 + 1
                         For Each r4x1Condition2 As DataRow In TablaUnitaria.Select("PRO_4x1='OK' AND P_4x1=0  AND IDMOTOR_4x1=" & m("IDMOTOR_4x1") & " AND SECUENCIA NOT IN (" & r4x1("secuencia") & ", " & r4x1Condition1("secuencia") & ")")
@@ -250,7 +250,7 @@ Partial Public Class VentaRapidaRetailEC
             Dim SumaPrecios3x2, PrecioCombo3x2 As Decimal
             For Each r3x2 As DataRow In filasModificadas3x2
                 If r3x2("P_3X2") = 0 Then
-                    cont3X2 = cont3X2 + 1
+                    cont3X2 = 1
                     For Each r3x2Condition1 As DataRow In TablaUnitaria.Select("PRO_3X2='OK' AND P_3X2=0  AND IDMOTOR_3X2=" & m("IDMOTOR_3X2") & " AND SECUENCIA NOT IN (" & r3x2("secuencia") & ")")
                         cont3X2 = cont3X2 + 1
                         For Each r3x2Condition2 As DataRow In TablaUnitaria.Select("PRO_3X2='OK' AND P_3X2=0  AND IDMOTOR_3X2=" & m("IDMOTOR_3X2") & " AND SECUENCIA NOT IN (" & r3x2("secuencia") & ", " & r3x2Condition1("secuencia") & ")")
@@ -298,7 +298,7 @@ Partial Public Class VentaRapidaRetailEC
             Dim SumaPrecios4x2, PrecioCombo4x2 As Decimal
             For Each r4x2 As DataRow In filasModificadas4x2
                 If r4x2("P_4x2") = 0 Then
-                    cont4X2 = cont4X2 + 1
+                    cont4X2 = 1
                     For Each r4x2Condition1 As DataRow In TablaUnitaria.Select("PRO_4x2='OK' AND P_4x2=0  AND IDMOTOR_4x2=" & m("IDMOTOR_4x2") & " AND SECUENCIA NOT IN (" & r4x2("secuencia") & ")")
                         cont4X2 = cont4X2 + 1
                         For Each r4x2Condition2 As DataRow In TablaUnitaria.Select("PRO_4x2='OK' AND P_4x2=0  AND IDMOTOR_4x2=" & m("IDMOTOR_4x2") & " AND SECUENCIA NOT IN (" & r4x2("secuencia") & ", " & r4x2Condition1("secuencia") & ")")
@@ -352,7 +352,7 @@ Partial Public Class VentaRapidaRetailEC
             Dim SumaPrecios4x3, PrecioCombo4x3 As Decimal
             For Each r4x3 As DataRow In filasModificadas4x3
                 If r4x3("P_4x3") = 0 Then
-                    cont4X3 = cont4X3 + 1
+                    cont4X3 = 1
                     For Each r4x3Condition1 As DataRow In TablaUnitaria.Select("PRO_4x3='OK' AND P_4x3=0  AND IDMOTOR_4x3=" & m("IDMOTOR_4x3") & " AND SECUENCIA NOT IN (" & r4x3("secuencia") & ")")
                         cont4X3 = cont4X3 + 1
                         For Each r4x3Condition2 As DataRow In TablaUnitaria.Select("PRO_4x3='OK' AND P_4x3=0  AND IDMOTOR_4x3=" & m("IDMOTOR_4x3") & " AND SECUENCIA NOT IN (" & r4x3("secuencia") & ", " & r4x3Condition1("secuencia") & ")")
