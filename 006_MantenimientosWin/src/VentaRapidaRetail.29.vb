@@ -41,6 +41,7 @@ Partial Public Class VentaRapidaRetail
                 ' TablaGlobal needs a row with idmotor 0.
                 cbDescuentosGlobales.EditValue = "0"
             End If
+            vg.Dispose()
         End If
 
         Validar_Panel_Producto(False, 0)

@@ -52,6 +52,7 @@ Partial Public Class VentaRapidaRetailEC
                 ' Setting EditValue raises this handler again, now with the value 0.
                 Me.cbDescuentosGlobales.EditValue = "0"
             End If
+            vale.Dispose()
         End If
         Me.Validar_Panel_Producto(False, 0)
         Me.RadioGroupPromociones.SelectedIndex = 0
