@@ -173,6 +173,7 @@ Partial Public Class VentaRapidaRetailEC
                 Limpiar()
                 Validar_Panel_Producto(False, 0)
             End If
+            frm.Dispose()
 
         End If
     End Sub
