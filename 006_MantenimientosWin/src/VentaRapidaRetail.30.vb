@@ -34,8 +34,14 @@ Partial Public Class VentaRapidaRetail
             w("secuencia") = cont
         Next
 
-        ' Every matching promotion first resets the marks on every row. The marks the pairing pass
-        ' sees are therefore those of the last promotion that entered a branch.
+        For Each w As DataRow In TablaUnitaria2doProducto.Rows
+            w("PRO2DO") = "NO"
+            w("PRO2DO_1") = "NO"
+            w("PRO2DO_2") = "NO"
+        Next
+
+        ' Every matching promotion adds its own marks, so the pairing pass sees the marks of every
+        ' matching promotion.
         For Each ListaPromocion In PromocionesActivas
             If ListaPromocion.TIPO_PROMOCION = "Descuento 2do Producto" Then
 
@@ -48,9 +54,6 @@ Partial Public Class VentaRapidaRetail
                     ' record which side matched. A row listed in both can take either role.
                     For Each ListaTablaUnitaria As DataRow In TablaUnitaria2doProducto.Rows
                         ListaTablaUnitaria("P2DO") = ListaTablaUnitaria("precio_unitario")
-                        ListaTablaUnitaria("PRO2DO") = "NO"
-                        ListaTablaUnitaria("PRO2DO_1") = "NO"
-                        ListaTablaUnitaria("PRO2DO_2") = "NO"
                         For Each ListaCatLin In ListaPromocion.CATEGORIASLINEAS
                             If ListaCatLin.IDLINEA = ListaTablaUnitaria("IDLINEA") Then
                                 ListaTablaUnitaria("PRO2DO") = "OK"
@@ -75,9 +78,6 @@ Partial Public Class VentaRapidaRetail
                     (ListaPromocion.PARAMETROS.FLAG_LISTA_PRECIO_OFERTA = "L" Or ListaPromocion.PARAMETROS.FLAG_LISTA_PRECIO_OFERTA = "O") Then
                     For Each ListaTablaUnitaria As DataRow In TablaUnitaria2doProducto.Rows
                         ListaTablaUnitaria("P2DO") = ListaTablaUnitaria("precio_unitario")
-                        ListaTablaUnitaria("PRO2DO") = "NO"
-                        ListaTablaUnitaria("PRO2DO_1") = "NO"
-                        ListaTablaUnitaria("PRO2DO_2") = "NO"
                         For Each ListaCatLin In ListaPromocion.CATEGORIASLINEAS
                             If ListaCatLin.IDLINEA = ListaTablaUnitaria("IDLINEA") Then
                                 ListaTablaUnitaria("PRO2DO") = "OK"
@@ -108,9 +108,6 @@ Partial Public Class VentaRapidaRetail
                     ' branch above takes those first. The marking is identical to it.
                     For Each ListaTablaUnitaria As DataRow In TablaUnitaria2doProducto.Rows
                         ListaTablaUnitaria("P2DO") = ListaTablaUnitaria("precio_unitario")
-                        ListaTablaUnitaria("PRO2DO") = "NO"
-                        ListaTablaUnitaria("PRO2DO_1") = "NO"
-                        ListaTablaUnitaria("PRO2DO_2") = "NO"
                         For Each ListaCatLin In ListaPromocion.CATEGORIASLINEAS
                             If ListaCatLin.IDLINEA = ListaTablaUnitaria("IDLINEA") Then
                                 ListaTablaUnitaria("PRO2DO") = "OK"
@@ -135,9 +132,6 @@ Partial Public Class VentaRapidaRetail
                     (ListaPromocion.PARAMETROS.FLAG_LISTA_PRECIO_OFERTA = "L" Or ListaPromocion.PARAMETROS.FLAG_LISTA_PRECIO_OFERTA = "O") Then
                     For Each ListaTablaUnitaria As DataRow In TablaUnitaria2doProducto.Rows
                         ListaTablaUnitaria("P2DO") = ListaTablaUnitaria("precio_unitario")
-                        ListaTablaUnitaria("PRO2DO") = "NO"
-                        ListaTablaUnitaria("PRO2DO_1") = "NO"
-                        ListaTablaUnitaria("PRO2DO_2") = "NO"
                         For Each ListaCatLin In ListaPromocion.CATEGORIASLINEAS
                             If ListaCatLin.IDLINEA = ListaTablaUnitaria("IDLINEA") And ListaPromocion.PARAMETROS.FLAG_TEMPORADAS = "S" Then
                                 ' With seasons, a first item also needs a CARACTERISTICAS entry
@@ -169,9 +163,6 @@ Partial Public Class VentaRapidaRetail
                     (ListaPromocion.PARAMETROS.FLAG_LISTA_PRECIO_OFERTA = "L" Or ListaPromocion.PARAMETROS.FLAG_LISTA_PRECIO_OFERTA = "O") Then
                     For Each ListaTablaUnitaria As DataRow In TablaUnitaria2doProducto.Rows
                         ListaTablaUnitaria("P2DO") = ListaTablaUnitaria("precio_unitario")
-                        ListaTablaUnitaria("PRO2DO") = "NO"
-                        ListaTablaUnitaria("PRO2DO_1") = "NO"
-                        ListaTablaUnitaria("PRO2DO_2") = "NO"
                         For Each ListaCatLin In ListaPromocion.CATEGORIASLINEAS
                             If ListaCatLin.IDLINEA = ListaTablaUnitaria("IDLINEA") Then
                                 If ListaPromocion.CARACTERISTICAS.Any(Function(x) x.IDCARACTERISTICA = ListaTablaUnitaria("codigo_caracteristica") And x.IDLINEA = ListaTablaUnitaria("IDLINEA")) Then

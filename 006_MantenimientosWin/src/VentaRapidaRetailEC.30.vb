@@ -40,8 +40,14 @@ Partial Public Class VentaRapidaRetailEC
             rowsecuencia("secuencia") = icorrelativo
         Next
 
-        ' Each matching promotion first resets P2DO and the three PRO2DO flags on every row.
-        ' Only the marks of the last matching promotion survive into the pairing pass.
+        For Each dr As DataRow In TablaUnitaria2doProducto.Rows
+            dr("PRO2DO") = "NO"
+            dr("PRO2DO_1") = "NO"
+            dr("PRO2DO_2") = "NO"
+        Next
+
+        ' Each matching promotion first resets P2DO on every row and then adds its own marks.
+        ' The marks of every matching promotion survive into the pairing pass.
         For Each p As MotorPromociones_BE In PromocionesActivas
             If p.TIPO_PROMOCION = "Descuento 2do Producto" Then
 
@@ -51,10 +57,6 @@ Partial Public Class VentaRapidaRetailEC
 
                     For Each dr As DataRow In TablaUnitaria2doProducto.Rows
                         dr("P2DO") = dr("precio_unitario")
-
-                        dr("PRO2DO") = "NO"
-                        dr("PRO2DO_1") = "NO"
-                        dr("PRO2DO_2") = "NO"
 
                         For Each l In p.CATEGORIASLINEAS
                             If l.IDLINEA = dr("IDLINEA") Then
@@ -77,10 +79,6 @@ Partial Public Class VentaRapidaRetailEC
 
                     For Each dr As DataRow In TablaUnitaria2doProducto.Rows
                         dr("P2DO") = dr("precio_unitario")
-
-                        dr("PRO2DO") = "NO"
-                        dr("PRO2DO_1") = "NO"
-                        dr("PRO2DO_2") = "NO"
 
                         For Each l In p.CATEGORIASLINEAS
                             If l.IDLINEA = dr("IDLINEA") Then
@@ -105,10 +103,6 @@ Partial Public Class VentaRapidaRetailEC
                     For Each dr As DataRow In TablaUnitaria2doProducto.Rows
                         dr("P2DO") = dr("precio_unitario")
 
-                        dr("PRO2DO") = "NO"
-                        dr("PRO2DO_1") = "NO"
-                        dr("PRO2DO_2") = "NO"
-
                         For Each l In p.CATEGORIASLINEAS
                             If l.IDLINEA = dr("IDLINEA") Then
                                 dr("PRO2DO") = "OK"
@@ -130,10 +124,6 @@ Partial Public Class VentaRapidaRetailEC
 
                     For Each dr As DataRow In TablaUnitaria2doProducto.Rows
                         dr("P2DO") = dr("precio_unitario")
-
-                        dr("PRO2DO") = "NO"
-                        dr("PRO2DO_1") = "NO"
-                        dr("PRO2DO_2") = "NO"
 
                         For Each l In p.CATEGORIASLINEAS
 
@@ -166,10 +156,6 @@ Partial Public Class VentaRapidaRetailEC
 
                     For Each dr As DataRow In TablaUnitaria2doProducto.Rows
                         dr("P2DO") = dr("precio_unitario")
-
-                        dr("PRO2DO") = "NO"
-                        dr("PRO2DO_1") = "NO"
-                        dr("PRO2DO_2") = "NO"
 
                         For Each l In p.CATEGORIASLINEAS
 
@@ -237,7 +223,7 @@ Partial Public Class VentaRapidaRetailEC
                             If pr.PARAMETROS.FLAG_CATEGORIAS = "S" And pr.PARAMETROS.FLAG_TEMPORADAS = "S" Then
 
                                 For Each l In pr.CATEGORIASLINEAS
-                                    If dr("IDLINEA") = l.IDLINEA AndAlso pr.CARACTERISTICAS.Any(Function(nom) nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA1") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA2") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA3") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA4") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA5")) Then
+                                    If dr("IDLINEA") = l.IDLINEA AndAlso pr.CARACTERISTICAS.Any(Function(nom) nom.NOMBRE_CARACTERISTICA = dr("CARACTERISTICA1") OrElse nom.NOMBRE_CARACTERISTICA = dr("CARACTERISTICA2") OrElse nom.NOMBRE_CARACTERISTICA = dr("CARACTERISTICA3") OrElse nom.NOMBRE_CARACTERISTICA = dr("CARACTERISTICA4") OrElse nom.NOMBRE_CARACTERISTICA = dr("CARACTERISTICA5")) Then
                                         Existente = True
                                         Exit For
                                     End If
@@ -377,6 +363,10 @@ Partial Public Class VentaRapidaRetailEC
                                     TransaccionCompleta = False
                                     Exit For
 
+                                Else
+                                    Existente = False
+                                    TransaccionCompleta = False
+                                    Existente2do = False
                                 End If
                             Else
                                 Existente = False
