@@ -5,6 +5,7 @@ Partial Public Class VentaRapidaRetail
         Dim frm As New DetalleDescuento
         frm.Tabla = TBDscto2doProductoLista
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 

@@ -18,10 +18,14 @@ Partial Public Class VentaRapidaRetailEC
         ' The dialog receives this table by reference, not a copy.
         oDetalleDescuento.Tabla = TBDscto2doProductoLista
         oDetalleDescuento.ShowDialog()
+        oDetalleDescuento.Dispose()
     End Sub
 
     Public Shared Function GetDataTableFromArrayq(array As Object()) As DataTable
         Dim dt As DataTable = New DataTable()
+        For i As Integer = 0 To array.Length - 1
+            dt.Columns.Add(String.Empty, GetType(Object))
+        Next
         dt.LoadDataRow(array, True)
         Return dt
     End Function
