@@ -76,8 +76,6 @@ Partial Public Class VentaRapidaRetailEC
                             Else
                                 row("porc_descuento") = 0
                             End If
-
-                            row("porc_descuento") = row("porc_descuento_back")
                         End If
 
                     Else
