@@ -67,9 +67,9 @@ Partial Public Class VentaRapidaRetail
                                         ' S_Total_Prendas_Vestir2 goes 90 and then 72.
                                         If cantidad_dsctos_en_la_fila = 1 Then
                                             S_Total_Prendas_Vestir2 = Decimal.Round((dr("importe_total") * ((100 - drDG("Descuento")) / 100)), 2)
-                                            S_Total_Prendas_Vestir = Decimal.Round((dr("importe_total") * ((100 - drDG("Descuento")) / 100)), 2)
+                                            S_Total_Prendas_Vestir += Decimal.Round((dr("importe_total") * ((100 - drDG("Descuento")) / 100)), 2)
                                         Else
-                                            S_Total_Prendas_Vestir = Decimal.Round((S_Total_Prendas_Vestir2 * ((100 - drDG("Descuento")) / 100)), 2)
+                                            S_Total_Prendas_Vestir = S_Total_Prendas_Vestir - S_Total_Prendas_Vestir2 + Decimal.Round((S_Total_Prendas_Vestir2 * ((100 - drDG("Descuento")) / 100)), 2)
                                             S_Total_Prendas_Vestir2 = Decimal.Round((S_Total_Prendas_Vestir2 * ((100 - drDG("Descuento")) / 100)), 2)
 
 

@@ -76,9 +76,9 @@ Partial Public Class VentaRapidaRetailEC
                                             ' each later one to the previous result, e.g. 100.00
                                             ' at 10% gives 90.00, then a second 10% gives 81.00.
                                             S_Total_Prendas_Vestir2 = Decimal.Round(row("importe_total") * ((100 - drowDsctoGlobal("Descuento")) / 100), 2)
-                                            S_Total_Prendas_Vestir = Decimal.Round(row("importe_total") * ((100 - drowDsctoGlobal("Descuento")) / 100), 2)
+                                            S_Total_Prendas_Vestir = S_Total_Prendas_Vestir + Decimal.Round(row("importe_total") * ((100 - drowDsctoGlobal("Descuento")) / 100), 2)
                                         Else
-                                            S_Total_Prendas_Vestir = S_Total_Prendas_Vestir + Decimal.Round((S_Total_Prendas_Vestir2) * ((100 - drowDsctoGlobal("Descuento")) / 100), 2)
+                                            S_Total_Prendas_Vestir = S_Total_Prendas_Vestir - S_Total_Prendas_Vestir2 + Decimal.Round((S_Total_Prendas_Vestir2) * ((100 - drowDsctoGlobal("Descuento")) / 100), 2)
                                             S_Total_Prendas_Vestir2 = Decimal.Round((S_Total_Prendas_Vestir2) * ((100 - drowDsctoGlobal("Descuento")) / 100), 2)
                                         End If
 
