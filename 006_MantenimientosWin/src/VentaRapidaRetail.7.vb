@@ -107,6 +107,9 @@ Partial Public Class VentaRapidaRetail
                 cbDescuentosGlobales.EditValue = "0"
                 cbConvenios.EditValue = 0
                 RadioGroupPromociones.SelectedIndex = 0
+                cbConvenios.Enabled = True
+                cbDescuentosGlobales.Enabled = True
+                RadioGroupPromociones.Enabled = True
             End If
         Else
             AlertControl1.Show(Me, "Ingresar Productos", "Debe Ingresar al menos un Producto", "", My.Resources.Resources.warning)

@@ -78,6 +78,9 @@ Partial Class VentaRapidaRetailEC
                 cbDescuentosGlobales.EditValue = "0"
                 cbConvenios.EditValue = 0
                 RadioGroupPromociones.SelectedIndex = 0
+                cbConvenios.Enabled = True
+                cbDescuentosGlobales.Enabled = True
+                RadioGroupPromociones.Enabled = True
             End If
         Else
             AlertControl1.Show(Me, "Ingresar Productos", "Debe Ingresar al menos un Producto", "", My.Resources.warning)
