@@ -247,7 +247,7 @@ Partial Public Class VentaRapidaRetailEC
 
                 ' "01/01/1900" stands for no end date. Otherwise the promotion stays valid until
                 ' 23:59 of FECHA_FIN.
-                If (promocion.FECHA_FIN <> "01/01/1900") Then
+                If (promocion.ESTADO AndAlso promocion.FECHA_FIN <> "01/01/1900") Then
                     If ((promocion.TIPO_PROMOCION = "Descuento Global" AndAlso promocion.CANTIDAD_TICKET_MAXIMO > 0) And (promocion.PARAMETROS.FLAG_DNI = "S") And (Date.Now > promocion.FECHA_FIN.Date.AddHours(23).AddMinutes(59))) Then
                         promocion.ESTADO = False
                         EstadoCantidadMaximaTicket = False
