@@ -280,7 +280,7 @@ Partial Public Class VentaRapidaRetail
         ' The searcher's original discount is kept separately from Dscto.
         NuevaFila("porc_descuento_back") = busGeneral.Tabla.Rows(0)("Dscto")
         NuevaFila("codigo_unimed_sunat") = busGeneral.Tabla.Rows(0)("codigo_unimed_sunat")
-        If busGeneral.Tabla.Rows(0)("TipoCompraIdItem") = "917" Then
+        If Not IsDBNull(busGeneral.Tabla.Rows(0)("TipoCompraIdItem")) AndAlso busGeneral.Tabla.Rows(0)("TipoCompraIdItem") = "917" Then
             NuevaFila("flag_consignacion") = "S"
         Else
             NuevaFila("flag_consignacion") = "N"

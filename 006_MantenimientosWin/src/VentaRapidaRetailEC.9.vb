@@ -109,7 +109,7 @@ Partial Public Class VentaRapidaRetailEC
         Try
             ' Only a search row with a non-empty, non-zero dni is treated as staff. The panel is
             ' still reset below in either case.
-            If Trim(busGeneral.Tabla.Rows(0).Item("dni")) <> 0 And Trim(busGeneral.Tabla.Rows(0).Item("dni")) <> "" Then
+            If Trim(busGeneral.Tabla.Rows(0).Item("dni")) <> "" AndAlso Trim(busGeneral.Tabla.Rows(0).Item("dni")) <> 0 Then
 
 
                 Dim Entidad As New Auxiliar_BE
@@ -272,7 +272,7 @@ Partial Public Class VentaRapidaRetailEC
         Row("codigoGS1") = busGeneral.Tabla.Rows(0).Item("codigoGS1")
         ' Rows whose purchase type is "917" are flagged as consignment. All others are flagged
         ' "N".
-        If busGeneral.Tabla.Rows(0).Item("TipoCompraIdItem") = "917" Then
+        If Not IsDBNull(busGeneral.Tabla.Rows(0).Item("TipoCompraIdItem")) AndAlso busGeneral.Tabla.Rows(0).Item("TipoCompraIdItem") = "917" Then
             Row("flag_consignacion") = "S"
         Else
             Row("flag_consignacion") = "N"
