@@ -79,10 +79,10 @@ Partial Public Class VentaRapidaRetailEdit
     ''' </summary>
     Private Sub busGeneral_Actualizado(ByVal Valor As String) Handles busGeneral.Actualizado
         If busGeneral.Codigo <> "" Then
-            If busGeneral.TipoBusqueda = eBusqueda_Nuevo.Vendedor_Retail Then
+            If busGeneral.TipoBusqueda = eBusqueda_Nuevo.Vendedor_Retail Or busGeneral.TipoBusqueda = eBusqueda_Nuevo.Vendedor Then
                 busGeneral.Filtro = ""
                 Bus_Vendedor()
-            ElseIf busGeneral.TipoBusqueda = eBusqueda_Nuevo.Cliente_Retail Then
+            ElseIf busGeneral.TipoBusqueda = eBusqueda_Nuevo.Cliente_Retail Or busGeneral.TipoBusqueda = eBusqueda_Nuevo.Cliente Then
                 ' Customer lookups are limited to tipo_persona = 1; seller lookups clear any
                 ' filter left by a customer search.
                 busGeneral.Filtro = "a.tipo_persona=1"

@@ -66,11 +66,11 @@ Partial Public Class VentaRapidaRetailEditLocal
 
     Private Sub busGeneral_Actualizado(ByVal Valor As String) Handles busGeneral.Actualizado
         If busGeneral.Codigo <> "" Then
-            If busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Vendedor Then
+            If busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Vendedor Or busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Vendedor_por_Letra Then
                 busGeneral.Filtro = ""
                 Bus_Vendedor()
 
-            ElseIf busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Cliente Then
+            ElseIf busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Cliente Or busGeneral.TipoBusqueda = General.eBusqueda_Nuevo.Clientes_por_Letra Then
                 ' Customer searches are filtered on a.tipo_persona=1. Seller searches have no
                 ' filter.
                 busGeneral.Filtro = "a.tipo_persona=1"
