@@ -62,7 +62,7 @@ Partial Public Class VentaRapidaRetail
         Tabla_FPV.Clear()
 
         '' PROCEDIMIENTO OK
-        Dim Forma_Pago_Venta As New VentaRapidaRetailFormaPago
+        Using Forma_Pago_Venta As New VentaRapidaRetailFormaPago
         Forma_Pago_Venta.Cambiar_FPV = True
         Forma_Pago_Venta.Flag_Venta_Rapida = True
         Forma_Pago_Venta.Tipo_Cambio = ConfigurationManager.AppSettings("tipo_cambio_pos")
@@ -159,6 +159,7 @@ Partial Public Class VentaRapidaRetail
         Else
             Validar_Panel_Producto(False)
         End If
+        End Using
     End Sub
 
     Sub Forma_Pago_Venta_Concesionario(ByVal Cod_Doc As String, ByVal idticket As Integer, ByVal importe_total As Decimal)

@@ -64,14 +64,13 @@ Partial Public Class VentaRapidaRetailEC
 
 
     Public Sub Forma_Pago_Venta(ByVal Cod_Doc As String)
-        Dim Formulario As VentaRapidaRetailFormaPago
         Dim validador As Boolean
 
         Call Actualizar_Labels()
         ' The payment form receives this same table, so it is emptied first to keep lines from an
         ' earlier attempt out of this payment.
         Tabla_FPV.Clear()
-        Formulario = New VentaRapidaRetailFormaPago
+        Using Formulario As New VentaRapidaRetailFormaPago
         Formulario.Cambiar_FPV = True
         Formulario.Flag_Venta_Rapida = True
         Formulario.Tipo_Cambio = ConfigurationManager.AppSettings("tipo_cambio_pos")
@@ -192,6 +191,7 @@ Partial Public Class VentaRapidaRetailEC
                 End If
             End If
         End If
+        End Using
     End Sub
 
     Public Sub Forma_Pago_Venta_Concesionario(ByVal Cod_Doc As String, ByVal idticket As Integer, ByVal importe_total As Decimal)

@@ -362,7 +362,7 @@ Partial Class VentaRapidaRetailEdit
             Next
             Tabla_FPV.AcceptChanges()
 
-            Dim x As New VentaRapidaRetailFormaPago
+            Using x As New VentaRapidaRetailFormaPago
             x.Cambiar_FPV = _Cambiar_FPV
             x.Flag_Venta_Rapida = False
             x.S_Total = S_Total
@@ -410,6 +410,7 @@ Partial Class VentaRapidaRetailEdit
             Else
                 Validar_Panel_Producto(False, 0)
             End If
+            End Using
 
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)

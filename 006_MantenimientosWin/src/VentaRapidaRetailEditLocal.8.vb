@@ -331,7 +331,7 @@ Partial Public Class VentaRapidaRetailEditLocal
             Tabla_FPV.AcceptChanges()
 
 
-            Dim objForma_Pago_Edit As New VentaRapidaRetailFormaPago
+            Using objForma_Pago_Edit As New VentaRapidaRetailFormaPago
 
             objForma_Pago_Edit.Cambiar_FPV = _Cambiar_FPV
             objForma_Pago_Edit.Flag_Venta_Rapida = False
@@ -383,6 +383,7 @@ Partial Public Class VentaRapidaRetailEditLocal
                 Validar_Panel_Producto(False, 0)
 
             End If
+            End Using
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try
