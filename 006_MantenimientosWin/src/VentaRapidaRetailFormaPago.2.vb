@@ -192,9 +192,10 @@ Partial Public Class VentaRapidaRetailFormaPago
                             Exit For
                         End If
 
-                    ElseIf GridView1.GetFocusedRowCellValue("importe") > SRecibir + dr("importe_total") Then
+                    ElseIf dr("codigo_forma_pagoventa") = GridView1.GetFocusedRowCellValue("codigo_forma_pagoventa") AndAlso GridView1.GetFocusedRowCellValue("importe") > SRecibir + dr("importe_total") Then
                         AlertControl1.Show(Me, "Error", "Esta cobrando mas de lo debido", "error", My.Resources.problema)
                         dr("importe") = dr("importe_total")
+                        Exit For
 
                     ElseIf dr("codigo_forma_pagoventa") = GridView1.GetFocusedRowCellValue("codigo_forma_pagoventa") Then
                         dr("importe_total") = GridView1.GetFocusedRowCellValue("importe")
@@ -275,7 +276,7 @@ Partial Public Class VentaRapidaRetailFormaPago
             UcDecimal_FPV.popTexto.ShowPopup()
             ' Loads the focused cell's current value into the popup, so it opens showing the
             ' existing amount.
-            UcDecimal_FPV.EditValue = CSng(GridView1.GetFocusedValue)
+            UcDecimal_FPV.EditValue = If(GridView1.GetFocusedValue Is Nothing OrElse IsDBNull(GridView1.GetFocusedValue), 0D, CDec(GridView1.GetFocusedValue))
         End If
     End Sub
     Private Sub UcDecimal_FPV_OK(ByVal Valor As String) Handles UcDecimal_FPV.OK
