@@ -281,6 +281,8 @@ Partial Public Class VentaRapidaRetailFormaPago
 
             btnVtaPersonal.Enabled = False
 
+            btnVale.Enabled = False
+
             btnEliminar.Enabled = False
 
             txtImporte.Enabled = False
@@ -887,6 +889,8 @@ Partial Public Class VentaRapidaRetailFormaPago
             Validar_Panel_Cobranza()
 
         End If
+
+        frmTarjeta.Dispose()
 
     End Sub
 
