@@ -648,8 +648,8 @@ Partial Public Class VentaRapidaRetailFormaPago
 
         dr = Tabla_FPV.NewRow()
 
-        ' movimiento is the row count plus one at the time of adding.
-        dr("movimiento") = Tabla_FPV.Rows.Count + 1
+        ' movimiento is the highest one so far plus one.
+        dr("movimiento") = Siguiente_Movimiento()
 
         dr("codigo_forma_pagoventa") = "001"
 
@@ -741,7 +741,7 @@ Partial Public Class VentaRapidaRetailFormaPago
 
         dr = Tabla_FPV.NewRow()
 
-        dr("movimiento") = Tabla_FPV.Rows.Count + 1
+        dr("movimiento") = Siguiente_Movimiento()
 
         dr("codigo_forma_pagoventa") = "001"
 

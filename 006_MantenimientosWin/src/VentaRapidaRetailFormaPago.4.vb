@@ -30,9 +30,8 @@ Partial Public Class VentaRapidaRetailFormaPago
             Next
 
             Tabla_FPV_Row = Tabla_FPV.NewRow
-            ' Movement numbers are 1-based. The count is taken before Add, so the third payment
-            ' gets 3.
-            Tabla_FPV_Row("movimiento") = Tabla_FPV.Rows.Count + 1
+            ' Movement numbers are 1-based: the highest one so far plus one.
+            Tabla_FPV_Row("movimiento") = Siguiente_Movimiento()
             Tabla_FPV_Row("codigo_forma_pagoventa") = Codigo_Forma_PagoVenta
             Tabla_FPV_Row("codigo_moneda") = "01"
             Tabla_FPV_Row("forma_pagoventa") = Forma_PagoVenta & " " & System.Configuration.ConfigurationManager.AppSettings("moneda_mn")
@@ -372,7 +371,7 @@ Partial Public Class VentaRapidaRetailFormaPago
             Tabla_FPV_Row_NC("flag_nc_otro_pos") = "S"
         End If
 
-        Tabla_FPV_Row_NC("movimiento") = Tabla_FPV.Rows.Count + 1
+        Tabla_FPV_Row_NC("movimiento") = Siguiente_Movimiento()
         Tabla_FPV_Row_NC("codigo_forma_pagoventa") = "004"
         Tabla_FPV_Row_NC("codigo_moneda") = "01"
         Tabla_FPV_Row_NC("forma_pagoventa") = "PAGO CON NC/" & Documento_NC & " " & System.Configuration.ConfigurationManager.AppSettings("moneda_mn")
@@ -485,8 +484,7 @@ Partial Public Class VentaRapidaRetailFormaPago
                     Importe_GiftCard = Tabla_FPV_Row_GiftCard("gift_importe_total")
                 End If
 
-                ' Computed before Add, so the row gets the next 1-based position.
-                Tabla_FPV_Row_GiftCard("movimiento") = Tabla_FPV.Rows.Count + 1
+                Tabla_FPV_Row_GiftCard("movimiento") = Siguiente_Movimiento()
                 Tabla_FPV_Row_GiftCard("codigo_forma_pagoventa") = System.Configuration.ConfigurationManager.AppSettings("codigo_gift_card_pos")
                 Tabla_FPV_Row_GiftCard("codigo_moneda") = "01"
                 Tabla_FPV_Row_GiftCard("forma_pagoventa") = "GIFT Nro " & BEGiftCard.Gift_Card & " " & System.Configuration.ConfigurationManager.AppSettings("moneda_mn")

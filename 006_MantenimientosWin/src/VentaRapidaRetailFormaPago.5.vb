@@ -73,7 +73,7 @@ Partial Public Class VentaRapidaRetailFormaPago
             Imp = DRow("gift_importe_total")
         End If
 
-        DRow("movimiento") = Tabla_FPV.Rows.Count + 1
+        DRow("movimiento") = Siguiente_Movimiento()
         DRow("codigo_forma_pagoventa") = ConfigurationManager.AppSettings("codigo_gift_card_pos")
         DRow("codigo_moneda") = "01"
         DRow("forma_pagoventa") = "GIFT Nro " + BEGiftCard.Gift_Card + " " + ConfigurationManager.AppSettings("moneda_mn")
@@ -91,6 +91,16 @@ Partial Public Class VentaRapidaRetailFormaPago
         GridView1.RefreshData()
         GridView1.BestFitColumns()
     End Sub
+
+    Private Function Siguiente_Movimiento() As Integer
+        Dim Maximo As Integer = 0
+        For Each RX As DataRow In Tabla_FPV.Rows
+            If RX.RowState <> DataRowState.Deleted AndAlso Not IsDBNull(RX("movimiento")) AndAlso CInt(RX("movimiento")) > Maximo Then
+                Maximo = CInt(RX("movimiento"))
+            End If
+        Next
+        Return Maximo + 1
+    End Function
 
 #End Region
 #End Region
@@ -148,7 +158,7 @@ Partial Public Class VentaRapidaRetailFormaPago
             End If
         Next
         DRow = Tabla_FPV.NewRow()
-        DRow("secuencia_movimiento") = Tabla_FPV.Rows.Count + 1
+        DRow("movimiento") = Siguiente_Movimiento()
         DRow("codigo_forma_pagoventa") = ConfigurationManager.AppSettings("codigo_venta_personal_pos")
         DRow("codigo_moneda") = "01"
         DRow("forma_pagoventa") = "DESCUENTO POR PLANILLA " + ConfigurationManager.AppSettings("moneda_mn")
@@ -216,6 +226,7 @@ Partial Public Class VentaRapidaRetailFormaPago
             Next
 
             Dim Imp_des = vale.BEVale.importe
+            Dim total_previo = total_vale
 
 
             If BEVale.flag_automatico = "S" Then
@@ -263,6 +274,9 @@ Partial Public Class VentaRapidaRetailFormaPago
 
             txtImporte.EditValue = Imp_des
             Vale_Actualizar(Imp_des)
+            If Not IsNothing(BEVale) Then
+                total_vale = total_previo
+            End If
             Validar_Panel_Cobranza()
 
         End If
@@ -285,10 +299,10 @@ Partial Public Class VentaRapidaRetailFormaPago
             Exit Sub
         End If
         Dim DRow As DataRow
-        ' A second vale is added to the existing vale line in currency 01 instead of creating a
-        ' new row. In that case this vale's idvale is not written to any line.
+        ' Only a vale line in currency 01 already holding this idvale is added to; any other vale
+        ' gets its own row with its idvale.
         For Each DRow In Tabla_FPV.Rows
-            If DRow("codigo_forma_pagoventa") = ConfigurationManager.AppSettings("codigo_vale_pos") And DRow("codigo_moneda") = "01" Then
+            If DRow("codigo_forma_pagoventa") = ConfigurationManager.AppSettings("codigo_vale_pos") And DRow("codigo_moneda") = "01" AndAlso Not IsDBNull(DRow("idvale")) AndAlso DRow("idvale") = BEVale.idvale Then
                 DRow("importe") += Imp
                 DRow("importe_total") += Imp
                 Exit Sub
@@ -305,7 +319,7 @@ Partial Public Class VentaRapidaRetailFormaPago
             Exit Sub
         End If
         DRow = Tabla_FPV.NewRow()
-        DRow("movimiento") = Tabla_FPV.Rows.Count + 1
+        DRow("movimiento") = Siguiente_Movimiento()
         DRow("codigo_forma_pagoventa") = FPV
         DRow("codigo_moneda") = "01"
         DRow("forma_pagoventa") = "VALE DE DESCUENTO " + ConfigurationManager.AppSettings("moneda_mn") + " | N°:" + BEVale.numero_vale
@@ -440,8 +454,7 @@ Partial Public Class VentaRapidaRetailFormaPago
                     Dim RX As DataRow
                     For Each RX In Tabla_FPV.Rows
                         ' Lines without movimiento get 0, so deleting a line with no movimiento
-                        ' removes every line that has none. Vuelto and VentaPersonal_Actualizar
-                        ' never set movimiento.
+                        ' removes every line that has none. Vuelto never sets movimiento.
                         If IsDBNull(RX("movimiento")) Then
                             RX("movimiento") = 0
                         End If
@@ -449,8 +462,8 @@ Partial Public Class VentaRapidaRetailFormaPago
                     ' Commits the 0 fill-ins above so the Select below compares committed values.
                     Tabla_FPV.AcceptChanges()
                     Dim ROW_FPV As DataRow
-                    ' This deletes every line sharing the focused movimiento. New lines take row
-                    ' count plus one, so after a deletion two lines can share a number.
+                    ' This deletes every line sharing the focused movimiento. New lines take the
+                    ' highest movimiento plus one.
                     For Each ROW_FPV In Tabla_FPV.Select("movimiento='" & move & "'")
                         ROW_FPV.Delete()
                     Next
@@ -460,6 +473,7 @@ Partial Public Class VentaRapidaRetailFormaPago
                     ' restarts at 0, so the 50% cap is recomputed from the vales entered again.
                     ' Delete only marks rows here; they are removed at the AcceptChanges that
                     ' follows.
+                    total_vale = 0
                     For Each ROW_FPV In Tabla_FPV.Rows
                         If ROW_FPV.Item("flag_vale").Equals("S") Then
                             ROW_FPV.Delete()
