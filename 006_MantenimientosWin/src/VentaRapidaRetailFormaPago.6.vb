@@ -13,7 +13,7 @@ Partial Public Class VentaRapidaRetailFormaPago
         If Format(SRecibir, "n") > 0 Then
             AlertControl1.Show(Me, "Error", "El importe total no esta completo", "error", My.Resources.problema)
             If Configuration.ConfigurationManager.AppSettings("flag_venta_credito_pos") = "S" Then
-                Dim _Mensaje As New Mensaje_Confirmacion
+                Using _Mensaje As New Mensaje_Confirmacion
                 _Mensaje.Titulo = "Venta al Credito"
                 _Mensaje.Mensaje = "¿Desea solicitar una autorizacion de credito?"
                 _Mensaje.ShowDialog()
@@ -21,7 +21,7 @@ Partial Public Class VentaRapidaRetailFormaPago
                 ' treated as a cancel.
                 If _Mensaje.Tag = "1" Then
                     If _Mensaje.Respuesta = True Then
-                        Dim _Explic As New Motivo_Referencia
+                        Using _Explic As New Motivo_Referencia
                         _Explic.Titulo = "Clave de Autorizacion"
                         _Explic.PWD = True
                         _Explic.ShowDialog()
@@ -46,6 +46,7 @@ Partial Public Class VentaRapidaRetailFormaPago
                             Validar_Panel_Cobranza()
                             Return False
                         End If
+                        End Using
                     Else
                         Validar_Panel_Cobranza()
                         Return False
@@ -54,6 +55,7 @@ Partial Public Class VentaRapidaRetailFormaPago
                     Validar_Panel_Cobranza()
                     Return False
                 End If
+                End Using
             Else
                 Validar_Panel_Cobranza()
                 Return False
