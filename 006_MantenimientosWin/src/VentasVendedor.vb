@@ -12,6 +12,7 @@ Public Class VentasVendedor
     Dim hora As String
     Dim minuto As String
     Dim contador As Int16
+    Dim codigoVendedor As Double
 
     Public Property idmodulo As Integer
 
@@ -70,15 +71,13 @@ Public Class VentasVendedor
     Sub Buscar_Inicio()
         Try
             btnBuscar.Enabled = False : btnExportar.Enabled = False
-            fechaIni = deFechaInicio.EditValue
-            fechaFin = deFechaFin.EditValue
 
 
             If idmodulo = 30 Then
                 ' Val turns an empty or Nothing code into 0.
-                TB = TelviZo.BusinessLogic.ConsultasVentasCaja_BL.VentasVendedor(fechaIni, fechaFin, Val(cboVendedores.Codigo))
+                TB = TelviZo.BusinessLogic.ConsultasVentasCaja_BL.VentasVendedor(fechaIni, fechaFin, codigoVendedor)
             Else
-                TB = TelviZo.BusinessLogic.ConsultasVentasCaja_BL.VentasVendedorCentral(fechaIni, fechaFin, Val(cboVendedores.Codigo))
+                TB = TelviZo.BusinessLogic.ConsultasVentasCaja_BL.VentasVendedorCentral(fechaIni, fechaFin, codigoVendedor)
             End If
 
             If TelviZo.BusinessEntities.General.CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.CyleNexLicores Then
@@ -104,9 +103,9 @@ Public Class VentasVendedor
                                 If dr_det.Item("flag_predeterminado") <> "S" Then
                                     ' Worked example: cantidad 27 with factor 12 gives 2.25 here,
                                     ' then Fix stores 2 boxes, and 27 Mod 12 leaves 3 bottles.
-                                    ' Boxes add up across every non-default presentation, while
-                                    ' bottles keep only the last one.
-                                    dec_cajas = dec_cajas + (dr.Item("cantidad") / dr_det.Item("factor_alm_multiplica_por"))
+                                    ' Boxes and bottles both keep only the last non-default
+                                    ' presentation.
+                                    dec_cajas = (dr.Item("cantidad") / dr_det.Item("factor_alm_multiplica_por"))
                                     dec_botellas = dr.Item("cantidad") Mod dr_det.Item("factor_alm_multiplica_por")
                                 End If
                             Next
@@ -125,7 +124,7 @@ Public Class VentasVendedor
             TB.AcceptChanges()
 
         Catch ex As Exception
-            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            Me.Invoke(New Action(Sub() AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)))
         End Try
     End Sub
 
@@ -145,6 +144,9 @@ Public Class VentasVendedor
     ''' </summary>
     Sub Buscar()
         If BackgroundWorker1.IsBusy Then Exit Sub
+        fechaIni = deFechaInicio.EditValue
+        fechaFin = deFechaFin.EditValue
+        codigoVendedor = Val(cboVendedores.Codigo)
         PB_Buscar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         BackgroundWorker1.RunWorkerAsync()
     End Sub
