@@ -17,6 +17,9 @@ Public Class VentasVendedorRDCDetalle
     Dim TBAcumulado As DataTable
     Dim hora, minuto As String
     Dim contador As Int16
+    Dim tiendaSel As Object
+    Dim horaVisibleSel As Boolean
+    Dim horaIniSel, horaFinSel As Object
     Public Property idmodulo As Integer
 
     Private Sub Con_ListaVentas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -60,35 +63,41 @@ Public Class VentasVendedorRDCDetalle
     Sub Buscar_Inicio()
         Try
 
-            btnBuscar.Enabled = False
-            btnExportar.Enabled = False
-            deFechaInicio.Enabled = True
-            deFechaFin.Enabled = True
+            Me.Invoke(New Action(Sub()
+                                     btnBuscar.Enabled = False
+                                     btnExportar.Enabled = False
+                                     deFechaInicio.Enabled = False
+                                     deFechaFin.Enabled = False
 
-            fechaIni = deFechaInicio.EditValue
-            fechaFin = deFechaFin.EditValue
+                                     fechaIni = deFechaInicio.EditValue
+                                     fechaFin = deFechaFin.EditValue
+                                     tiendaSel = rgTienda.EditValue
+                                     horaVisibleSel = teHoraIni.Visible
+                                     horaIniSel = teHoraIni.Value
+                                     horaFinSel = teHoraFin.Value
+                                 End Sub))
 
             ' The four tables are only reloaded when idmodulo is 30. For any other module they
             ' keep their previous contents.
             If (idmodulo = 30) Then
-                TBDetalle = ConsultasVentasCaja_BL.VentasVendedorDetalle(fechaIni, fechaFin, rgTienda.EditValue)
-                TBSucursal = ConsultasVentasCaja_BL.VentasVendedorSucursal(fechaIni, fechaFin, rgTienda.EditValue)
-                TBAcumulado = ConsultasVentasCaja_BL.VentasVendedorDetalleAcumulado(fechaIni, fechaFin, rgTienda.EditValue)
+                TBDetalle = ConsultasVentasCaja_BL.VentasVendedorDetalle(fechaIni, fechaFin, tiendaSel)
+                TBSucursal = ConsultasVentasCaja_BL.VentasVendedorSucursal(fechaIni, fechaFin, tiendaSel)
+                TBAcumulado = ConsultasVentasCaja_BL.VentasVendedorDetalleAcumulado(fechaIni, fechaFin, tiendaSel)
                 Dim strHoraFin As String
                 Dim strHoraIni As String
                 ' The hour editors are visible only while the "H" tab is selected (see
                 ' tabConsulta_Click). Otherwise empty strings are passed, so the hour query gets
                 ' no range.
-                If (teHoraIni.Visible) Then
+                If (horaVisibleSel) Then
                     ' Hours go as two-digit text, e.g. 9 becomes "09" and 23 stays "23".
-                    strHoraIni = String.Format("{0:00}", teHoraIni.Value)
-                    strHoraFin = String.Format("{0:00}", teHoraFin.Value)
+                    strHoraIni = String.Format("{0:00}", horaIniSel)
+                    strHoraFin = String.Format("{0:00}", horaFinSel)
                 Else
                     strHoraIni = ""
                     strHoraFin = ""
                 End If
 
-                TBHora = ConsultasVentasCaja_BL.VentasVendedorDetalleXhora(fechaIni, fechaFin, rgTienda.EditValue, strHoraIni, strHoraFin)
+                TBHora = ConsultasVentasCaja_BL.VentasVendedorDetalleXhora(fechaIni, fechaFin, tiendaSel, strHoraIni, strHoraFin)
             End If
             TBSucursal.AcceptChanges()
             TBDetalle.AcceptChanges()
@@ -96,7 +105,11 @@ Public Class VentasVendedorRDCDetalle
             TBHora.AcceptChanges()
 
         Catch ex As Exception
-            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
+            TBDetalle = Nothing
+            TBSucursal = Nothing
+            TBAcumulado = Nothing
+            TBHora = Nothing
+            Me.Invoke(New Action(Sub() AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)))
         End Try
     End Sub
     Sub Buscar_Fin()
