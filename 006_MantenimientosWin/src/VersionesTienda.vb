@@ -17,7 +17,12 @@ Public Class VersionesTienda
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        Help_Desk_BL.TraerVersionesTiendas()
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message)
+            Return
+        End If
+        gvDetalle.GridControl.DataSource = Help_Desk_BL.VerVersionTiendas()
+        gvDetalle.BestFitColumns()
     End Sub
 
 
