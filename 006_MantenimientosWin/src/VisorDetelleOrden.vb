@@ -18,6 +18,9 @@ Public Class VisorDetelleOrden
     Private Sub btnAceptar_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAceptar.ItemClick
         ' Boolean True concatenates to "True", so the filter reads "ok=True"; the returned rows
         ' belong to TB, not copies.
+        If BackgroundWorker1.IsBusy OrElse Not TB.Columns.Contains("ok") Then
+            Exit Sub
+        End If
         Filas = TB.Select("ok=" & True & "")
         ' Tag = 1 tells the caller the user accepted; only this handler sets it.
         Me.Tag = 1
