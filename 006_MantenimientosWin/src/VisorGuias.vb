@@ -80,9 +80,11 @@ Public Class VisorGuias
         Dim _listatmp As New List(Of KeyValuePair(Of Integer, String))
         ' UpdateCurrentRow commits the check box still being edited, so the last ticked row is in
         ' TB. The filter reads ok='True', since True is joined into the string as text.
-        For Each row As DataRow In TB.Select("ok='" & True & "'")
-            _listatmp.Add(New KeyValuePair(Of Integer, String)(CInt(row("idkardex")), CStr(row("documento"))))
-        Next
+        If TB.Columns.Contains("ok") Then
+            For Each row As DataRow In TB.Select("ok='" & True & "'")
+                _listatmp.Add(New KeyValuePair(Of Integer, String)(CInt(row("idkardex")), CStr(row("documento"))))
+            Next
+        End If
 
         lista = _listatmp
 
