@@ -12,9 +12,10 @@ Public Class aprobaciones
         Me.actualizar()
     End Sub
     Sub actualizar()
-        BarEditItem1.Visibility = BarItemVisibility.Always
         ' RunWorkerAsync throws if a load is still running, so a second refresh must not start
         ' before RunWorkerCompleted fires.
+        If BackgroundWorker1.IsBusy Then Return
+        BarEditItem1.Visibility = BarItemVisibility.Always
         BackgroundWorker1.RunWorkerAsync()
     End Sub
     ''' <summary>
@@ -22,11 +23,11 @@ Public Class aprobaciones
     ''' </summary>
     Sub hilo_inicio()
         Try
-            ' If the load throws, the exception is swallowed and TBAprobaciones keeps its previous
-            ' table, so the grid shows the last loaded data.
+            ' If the load throws, the exception is passed on to RunWorkerCompleted and TBAprobaciones
+            ' keeps its previous table, so the grid shows the last loaded data.
             TBAprobaciones = TelviZo.BusinessLogic.Aprobaciones_BL.traerAprobaciones()
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -54,6 +55,9 @@ Public Class aprobaciones
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Me.hilo_fin()
+        If e.Error IsNot Nothing Then
+            Me.AlertControl1.Show(Me, "Error", "No se pudieron cargar las aprobaciones", "error", My.Resources.problema)
+        End If
     End Sub
 
     Private Sub aprobaciones_Load(sender As Object, e As EventArgs) Handles MyBase.Load
