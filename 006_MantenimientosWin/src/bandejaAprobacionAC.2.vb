@@ -42,11 +42,15 @@ Partial Public Class bandejaAprobacionAC
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' RunWorkerCompleted is raised back on the UI thread, so binding the grid and changing the
         ' toolbar here is allowed.
-        GridControl2.DataSource = TB
-        BandedGridView1.BestFitColumns()
         btnProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         btnAprobar.Enabled = True
         btnDesaprobar.Enabled = True
+        If msje_error <> "" Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msje_error, My.Resources.problema)
+            Exit Sub
+        End If
+        GridControl2.DataSource = TB
+        BandedGridView1.BestFitColumns()
 
     End Sub
 
@@ -137,7 +141,7 @@ Partial Public Class bandejaAprobacionAC
             Dim msj As New Mensaje_Confirmacion
             Dim documento As String = BandedGridView1.GetFocusedRowCellValue("documento")
             msj.Mensaje = "Seguro que desea Anular el Doc. " & documento
-            msj.Text = "Aprobación"
+            msj.Text = "Anulación"
             msj.ShowDialog()
             If msj.Respuesta = True Then
 
