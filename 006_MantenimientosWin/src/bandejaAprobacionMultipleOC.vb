@@ -95,6 +95,7 @@ Public Class bandejaAprobacionMultipleOC
                             ' Delete only marks the row; the grid hides deleted rows, so the order
                             ' drops out of view.
                             r.Delete()
+                            Exit For
                         End If
                     Next
                 End If
@@ -107,13 +108,17 @@ Public Class bandejaAprobacionMultipleOC
 
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        ' This handler runs on the UI thread, so the grid is bound here and not in DoWork.
-        gcCabecera.DataSource = TB
-        gvCabecera.BestFitColumns()
-
         btnProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         btnAprobar.Enabled = True
         btnDesaprobar.Enabled = True
+        If msje_error <> "" Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema",
+                             msje_error, My.Resources.problema)
+            Exit Sub
+        End If
+        ' This handler runs on the UI thread, so the grid is bound here and not in DoWork.
+        gcCabecera.DataSource = TB
+        gvCabecera.BestFitColumns()
     End Sub
 
     
