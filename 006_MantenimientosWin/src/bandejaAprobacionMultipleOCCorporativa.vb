@@ -93,16 +93,18 @@ Public Class bandejaAprobacionMultipleOCCorporativa
                 be = Aprobaciones_BL.traeAprobacionPoriD(row("idaprobacion"))
                 If be.Flag_secuencia = "S" Then
                     TB_RUTA = Compra_Orden_BL.rutaAprobacion(row("idbandeja"))
-                    ' Compute returns DBNull when no route row has flag_aprobado 'N'. Assigning
-                    ' that to an Integer throws, which ends the filtering early, and
-                    ' RunWorkerCompleted still binds whatever TB holds.
-                    nivel_maximo = TB_RUTA.Compute("min(nivel)", "flag_aprobado='N'")
+                    ' Compute returns DBNull when no route row has flag_aprobado 'N'. Such an
+                    ' order is left as it is.
+                    Dim minimo As Object = TB_RUTA.Compute("min(nivel)", "flag_aprobado='N'")
+                    If IsDBNull(minimo) Then Continue For
+                    nivel_maximo = minimo
                     For Each row_ In TB_RUTA.Select("codigo_usuario='" & ConfigurationManager.AppSettings("usuario_id") & "'")
                         If row("nivel") <> nivel_maximo Then
                             ' Delete on an Unchanged row only marks it Deleted, so the row stays
                             ' in TB.Rows while the outer loop runs. The grid's default DataView
                             ' then hides it.
                             row.Delete()
+                            Exit For
                         End If
                     Next
                 End If
@@ -114,11 +116,15 @@ Public Class bandejaAprobacionMultipleOCCorporativa
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        gcCabecera.DataSource = TB
-        gvCabecera.BestFitColumns()
         btnProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         btnAprobar.Enabled = True
         btnDesaprobar.Enabled = True
+        If msje_error <> "" Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msje_error, My.Resources.problema)
+            Exit Sub
+        End If
+        gcCabecera.DataSource = TB
+        gvCabecera.BestFitColumns()
     End Sub
 
     Private Sub btnAprobar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAprobar.ItemClick
