@@ -100,15 +100,15 @@ Public Class bandejaAprobacionOC
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        btnProgreso.Visibility = BarItemVisibility.Never
+        btnAprobar.Enabled = True
+        btnDesaprobar.Enabled = True
         If msje_error <> "" Then
             AlertControl1.Show(Me, "Proceso denegando", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msje_error, My.Resources.problema)
             Exit Sub
         End If
         gcCabecera.DataSource = TB
         gvCabecera.BestFitColumns()
-        btnProgreso.Visibility = BarItemVisibility.Never
-        btnAprobar.Enabled = True
-        btnDesaprobar.Enabled = True
     End Sub
     Private Sub btnAprobar_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAprobar.ItemClick
         ' With no focused row the value is Nothing, which compares as 0, so the error alert is
