@@ -98,6 +98,9 @@ Public Class bandejaAprobacionPPTO
         If msje_error <> "" Then
 
             AlertControl1.Show(Me, "Proceso denegando", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msje_error, My.Resources.problema)
+            Me.btnProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            Me.btnAprobar.Enabled = True
+            Me.btnDesaprobar.Enabled = True
             Exit Sub
         End If
 
@@ -235,9 +238,9 @@ Public Class bandejaAprobacionPPTO
         Exportar()
     End Sub
     Sub Exportar()
-        ' The export path is the temp file name with a suffix appended, e.g.
-        ' tmp1A2B.tmp_Productos.xls, so each export writes a new file.
-        Dim resultado As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Productos.xls"
+        ' The export path is a random name in the temp directory with a suffix appended, e.g.
+        ' x1a2b3c4.d5e_Productos.xls, so each export writes a new file.
+        Dim resultado As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName() + "_Productos.xls")
         BandedGridView1.ExportToXls(resultado)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
