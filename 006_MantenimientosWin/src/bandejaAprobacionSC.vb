@@ -83,6 +83,9 @@ Public Class bandejaAprobacionSC
         If msje_error <> "" Then
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msje_error, My.Resources.problema)
             msje_error = ""
+            btnProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            btnAprobar.Enabled = True
+            btnDesaprobar.Enabled = True
             Return
         End If
 
@@ -137,7 +140,7 @@ Public Class bandejaAprobacionSC
                 Dim motivo As New Motivo_Referencia
                 motivo.Titulo = "Observación"
                 motivo.ShowDialog()
-                If f.Tag = "1" Then
+                If motivo.Tag = "1" Then
                     Dim observacion As String = motivo.Referencia
                     If Compra_Solicitud_BL.desaprobarSC(gvCabecera.GetFocusedRowCellValue("idsolicitud"), gvCabecera.GetFocusedRowCellValue("idauditoria"), observacion) Then
                         actualizar()
