@@ -55,8 +55,10 @@ Partial Public Class consignaciones
     End Sub
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Call Actualizar_Inicio()
+        If BackgroundWorker1.CancellationPending Then e.Cancel = True
     End Sub
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Cancelled OrElse Me.IsDisposed OrElse Me.Disposing Then Exit Sub
         Call Actualizar_Fin()
     End Sub
     Private Sub btnBuscar_Click(sender As System.Object, e As System.EventArgs) Handles btnBuscar.Click
