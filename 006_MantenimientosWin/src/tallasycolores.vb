@@ -121,15 +121,17 @@ Public Class tallasycolores
 
         ' Only rows whose "ok" checkbox is ticked; these two arrays are also what Grabar later
         ' sends, so ticks changed after the last build are not saved.
-        filas_Tallas = TBTallas.Select("ok='" & True & "'")
-        filas_Colores = TBColores.Select("ok='" & True & "'")
+        Dim nuevas_Tallas As DataRow() = TBTallas.Select("ok='" & True & "'")
+        Dim nuevos_Colores As DataRow() = TBColores.Select("ok='" & True & "'")
 
         ' At least one size and one colour are required; otherwise the previous grid stays as it
         ' was.
-        If filas_Tallas.Length = 0 Or filas_Colores.Length = 0 Then
+        If nuevas_Tallas.Length = 0 Or nuevos_Colores.Length = 0 Then
             AlertControl1.Show(Me, "Proceso denegado", "Debes elegir al menos 1 Talla y 1 Color", "", My.Resources.problema)
             Exit Sub
         End If
+        filas_Tallas = nuevas_Tallas
+        filas_Colores = nuevos_Colores
 
         ' Clone copies only the schema, so TB starts with the colour columns and then takes just
         ' the ticked colour rows.
