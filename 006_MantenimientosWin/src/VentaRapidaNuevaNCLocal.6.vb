@@ -203,7 +203,7 @@ Partial Public Class VentaRapidaNuevaNCLocal
                     ' 370 at 3.70 gives 100. Other currency codes leave these columns unset.
                     fila("total_inafecto") = Convert.ToDouble(BE.Importe_InAfecto) / ConfigurationManager.AppSettings("tipo_cambio")
                     fila("total_afecto") = Convert.ToDouble(BE.Importe_SubTotal) / ConfigurationManager.AppSettings("tipo_cambio")
-                    fila("total_igv") = totalIGV
+                    fila("total_igv") = Convert.ToDouble(totalIGV) / ConfigurationManager.AppSettings("tipo_cambio")
                     fila("total") = Convert.ToDouble(BE.Importe_Total) / ConfigurationManager.AppSettings("tipo_cambio")
                 End If
 

@@ -114,7 +114,7 @@ Partial Public Class VentaRapidaRetail
                     ' unset.
                     filaImporte.Item("total_inafecto") = Convert.ToDouble(BE.Importe_InAfecto) / configurationmanager.AppSettings("tipo_cambio")
                     filaImporte.Item("total_afecto") = Convert.ToDouble(BE.Importe_SubTotal) / configurationmanager.AppSettings("tipo_cambio")
-                    filaImporte.Item("total_igv") = total_igv
+                    filaImporte.Item("total_igv") = Convert.ToDouble(total_igv) / configurationmanager.AppSettings("tipo_cambio")
                     filaImporte.Item("total") = Convert.ToDouble(BE.Importe_Total) / configurationmanager.AppSettings("tipo_cambio")
                 End If
 

@@ -305,11 +305,11 @@ Partial Public Class VentaRapidaRetailEdit
                     X_Datarow("total_igv") = ImporteImpuestoTotal
                     X_Datarow("total") = Me.BE.Importe_Total
                 ElseIf Me.BE.Codigo_Moneda = "02" Then
-                    ' In dollars, only the three document totals are divided by the configured
-                    ' rate; total_igv keeps the summed line tax.
+                    ' In dollars, the document totals and the tax are divided by the configured
+                    ' rate.
                     X_Datarow("total_inafecto") = Me.BE.Importe_InAfecto / ConfigurationManager.AppSettings("tipo_cambio")
                     X_Datarow("total_afecto") = Me.BE.Importe_SubTotal / ConfigurationManager.AppSettings("tipo_cambio")
-                    X_Datarow("total_igv") = ImporteImpuestoTotal
+                    X_Datarow("total_igv") = ImporteImpuestoTotal / ConfigurationManager.AppSettings("tipo_cambio")
                     X_Datarow("total") = Me.BE.Importe_Total / ConfigurationManager.AppSettings("tipo_cambio")
                 End If
                 ' The group separators from "n" are removed before the conversion to words, so

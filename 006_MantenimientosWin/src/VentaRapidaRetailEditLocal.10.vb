@@ -347,7 +347,7 @@ Partial Public Class VentaRapidaRetailEditLocal
                     ' rate.
                     Tabla("total_inafecto") = Me.BE.Importe_InAfecto / CDbl(ConfigurationManager.AppSettings("tipo_cambio"))
                     Tabla("total_afecto") = Me.BE.Importe_SubTotal / CDbl(ConfigurationManager.AppSettings("tipo_cambio"))
-                    Tabla("total_igv") = Total_Impuesto
+                    Tabla("total_igv") = Total_Impuesto / CDbl(ConfigurationManager.AppSettings("tipo_cambio"))
                     Tabla("total") = Me.BE.Importe_Total / CDbl(ConfigurationManager.AppSettings("tipo_cambio"))
                 End If
                 ' Formats with group separators and then strips commas before spelling the amount,
