@@ -79,7 +79,7 @@ Partial Public Class VentaRapidaRetailEC
                     ' totals unset.
                     Fila("total_inafecto") = Convert.ToDouble(BE.Importe_InAfecto) / ConfigurationManager.AppSettings("tipo_cambio")
                     Fila("total_afecto") = Convert.ToDouble(BE.Importe_SubTotal) / ConfigurationManager.AppSettings("tipo_cambio")
-                    Fila("total_igv") = Total_impuesto
+                    Fila("total_igv") = Convert.ToDouble(Total_impuesto) / ConfigurationManager.AppSettings("tipo_cambio")
                     Fila("total") = Convert.ToDouble(BE.Importe_Total) / ConfigurationManager.AppSettings("tipo_cambio")
                 End If
 
@@ -111,8 +111,7 @@ Partial Public Class VentaRapidaRetailEC
 
             ' Appending "_repx" gives a separate path, which WriteAllText creates when it writes
             ' the layout.
-            Dim myTempFile As String = My.Computer.FileSystem.GetTempFileName
-            myTempFile = myTempFile & "_repx"
+            Dim myTempFile As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & "_repx"
 
             Dim serieActiva As New Documento_Serie_BE
             Dim plantillaActiva As New Plantilla_BE
@@ -129,6 +128,7 @@ Partial Public Class VentaRapidaRetailEC
             End If
             File.WriteAllText(myTempFile, plantillaActiva.Archivo)
             rpt.LoadLayout(myTempFile)
+            File.Delete(myTempFile)
             rpt.SqlConnection1.ConnectionString = General.Conexion
 
             rpt.DataSource = D
@@ -195,11 +195,11 @@ Partial Public Class VentaRapidaRetailEC
         Next
 
 
-        Dim Temp As String = My.Computer.FileSystem.GetTempFileName
-        Temp = Temp & "_repx"
+        Dim Temp As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & "_repx"
 
         File.WriteAllText(Temp, TBSeries.Rows(0).Item("archivo"))
         rpt.LoadLayout(Temp)
+        File.Delete(Temp)
         rpt.SqlConnection1.ConnectionString = General.Conexion
 
         rpt.DataSource = DS
