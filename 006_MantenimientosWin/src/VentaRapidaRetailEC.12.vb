@@ -238,6 +238,7 @@ Partial Public Class VentaRapidaRetailEC
                             End If
                         End If
                         If Aux_FlagMotor Then
+                            Dim Aux_Porcentaje As Decimal = itemPromocion.PORC_DESCUENTO_MINIMO
                             If itemPromocion.PRECIO_OFERTA > 0 Then
                                 If itemPromocion.PORC_DESCUENTO_MINIMO > 0 Then
                                     ' With an offer price, the percentage is taken from the offer
@@ -256,12 +257,12 @@ Partial Public Class VentaRapidaRetailEC
                                 Aux_Precio = params.Precio - ((itemPromocion.PORC_DESCUENTO_MINIMO / 100) * params.Precio)
                                 Aux_DescuentoMaximo = ((itemPromocion.PORC_DESCUENTO_MINIMO / 100) * params.Precio)
                                 ' A TOPEMAXIMO of 0 means no cap. A capped amount rewrites the
-                                ' engine's percentage: price 200 at 25% gives 50, and a cap of 30
+                                ' recorded percentage: price 200 at 25% gives 50, and a cap of 30
                                 ' turns it into 15% and price 170.
                                 If Aux_DescuentoMaximo > itemPromocion.TOPEMAXIMO And itemPromocion.TOPEMAXIMO > 0 Then
                                     Aux_DescuentoMaximo = itemPromocion.TOPEMAXIMO
-                                    itemPromocion.PORC_DESCUENTO_MINIMO = (Aux_DescuentoMaximo / params.Precio) * 100
-                                    Aux_Precio = params.Precio - ((itemPromocion.PORC_DESCUENTO_MINIMO / 100) * params.Precio)
+                                    Aux_Porcentaje = (Aux_DescuentoMaximo / params.Precio) * 100
+                                    Aux_Precio = params.Precio - ((Aux_Porcentaje / 100) * params.Precio)
                                 End If
                             End If
                             ' Ties go to the later engine. An engine at 0% with no offer price
@@ -271,8 +272,8 @@ Partial Public Class VentaRapidaRetailEC
                                 Aux_VarDescuento.IDMOTOR = itemPromocion.IDMOTOR
                                 Aux_VarDescuento.IDMOTOR2 = itemPromocion.IDMOTOR2
                                 Aux_VarDescuento.TIPO_PROMOCION = itemPromocion.TIPO_PROMOCION
-                                Aux_VarDescuento.PORC_DESCUENTO_MINIMO = itemPromocion.PORC_DESCUENTO_MINIMO
-                                Aux_VarDescuento.PORC_DESCUENTO_MINIMO1 = itemPromocion.PORC_DESCUENTO_MINIMO
+                                Aux_VarDescuento.PORC_DESCUENTO_MINIMO = Aux_Porcentaje
+                                Aux_VarDescuento.PORC_DESCUENTO_MINIMO1 = Aux_Porcentaje
                                 Aux_VarDescuento.PORC_DESCUENTO_MINIMO2 = 0.0
                                 Aux_VarDescuento.PRECIO_OFERTA = itemPromocion.PRECIO_OFERTA
                                 Aux_VarDescuento.ONOMASTICO_CANTIDAD_ITEMS_MAXIMO = itemPromocion.ONOMASTICO_CANTIDAD_ITEMS_MAXIMO
@@ -593,13 +594,12 @@ Partial Public Class VentaRapidaRetailEC
                                             Row_2doProd("PRECIO_OFERTA") = linapromds.PRECIO_OFERTA
 
                                             ' The second product's description is already copied
-                                            ' into the row above. The variable is then reused for
-                                            ' the scanned item, so these two steps must keep this
-                                            ' order.
-                                            objproductolinapromds = Producto_BL.ObtenerLight(params.Codigo_padre)
+                                            ' into the row above. The scanned item is read into its
+                                            ' own variable so the second product's stays intact.
+                                            Dim objProductoEscaneado As Producto_BE = Producto_BL.ObtenerLight(params.Codigo_padre)
 
                                             Row_2doProd("CODIGO_PRODUCTO") = params.Codigo_padre
-                                            Row_2doProd("DESCRIPCION") = objproductolinapromds.Producto
+                                            Row_2doProd("DESCRIPCION") = objProductoEscaneado.Producto
                                             Row_2doProd("PRECIO_UNITARIO") = params.Precio
                                             Row_2doProd("IDLINEA") = params.Idlinea
                                             Row_2doProd("LINEA") = rowlinapromds("linea")
