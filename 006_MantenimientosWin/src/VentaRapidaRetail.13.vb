@@ -84,12 +84,12 @@ Partial Public Class VentaRapidaRetail
                                     Tipo_Promocion.idmotor_2x1 = promo.IDMOTOR
                                     Tipo_Promocion.glosa_descuento_2x1 = promo.GLOSA
                                 Else
-                                    Tipo_Promocion.PRO_2x1 = "NO"
-                                    Tipo_Promocion.PRO_3x1 = "NO"
-                                    Tipo_Promocion.PRO_3x2 = "NO"
-                                    Tipo_Promocion.PRO_4x1 = "NO"
-                                    Tipo_Promocion.PRO_4x2 = "NO"
-                                    Tipo_Promocion.PRO_4x3 = "NO"
+                                    If Tipo_Promocion.PRO_2x1 <> "OK" Then Tipo_Promocion.PRO_2x1 = "NO"
+                                    If Tipo_Promocion.PRO_3x1 <> "OK" Then Tipo_Promocion.PRO_3x1 = "NO"
+                                    If Tipo_Promocion.PRO_3x2 <> "OK" Then Tipo_Promocion.PRO_3x2 = "NO"
+                                    If Tipo_Promocion.PRO_4x1 <> "OK" Then Tipo_Promocion.PRO_4x1 = "NO"
+                                    If Tipo_Promocion.PRO_4x2 <> "OK" Then Tipo_Promocion.PRO_4x2 = "NO"
+                                    If Tipo_Promocion.PRO_4x3 <> "OK" Then Tipo_Promocion.PRO_4x3 = "NO"
                                 End If
                             Case 3
                                 Select Case promo.CANTIDAD_PAGO

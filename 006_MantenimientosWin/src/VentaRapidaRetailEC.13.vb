@@ -100,15 +100,15 @@ Partial Public Class VentaRapidaRetailEC
                                     rtn.idmotor_2x1 = m.IDMOTOR
                                     rtn.glosa_descuento_2x1 = m.GLOSA
                                 ' An unsupported pay quantity writes "NO" into every slot listed
-                                ' here. That also clears an "OK" left by an earlier motor in this
-                                ' loop, e.g. a 3x2 found before a 2x2 motor.
+                                ' here that an earlier motor in this loop has not set to "OK",
+                                ' e.g. a 3x2 found before a 2x2 motor is kept.
                                 Case Else
-                                    rtn.PRO_2x1 = "NO"
-                                    rtn.PRO_3x1 = "NO"
-                                    rtn.PRO_3x2 = "NO"
-                                    rtn.PRO_4x1 = "NO"
-                                    rtn.PRO_4x2 = "NO"
-                                    rtn.PRO_4x3 = "NO"
+                                    If rtn.PRO_2x1 <> "OK" Then rtn.PRO_2x1 = "NO"
+                                    If rtn.PRO_3x1 <> "OK" Then rtn.PRO_3x1 = "NO"
+                                    If rtn.PRO_3x2 <> "OK" Then rtn.PRO_3x2 = "NO"
+                                    If rtn.PRO_4x1 <> "OK" Then rtn.PRO_4x1 = "NO"
+                                    If rtn.PRO_4x2 <> "OK" Then rtn.PRO_4x2 = "NO"
+                                    If rtn.PRO_4x3 <> "OK" Then rtn.PRO_4x3 = "NO"
                             End Select
                         Case 3
                             Select Case m.CANTIDAD_PAGO
