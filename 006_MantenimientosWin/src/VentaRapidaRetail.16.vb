@@ -606,7 +606,9 @@ Partial Public Class VentaRapidaRetail
 
                 End If
 
-                oImprimeTicket.ImprimirTicket(archivoCarga, SerieCorrelativo, ConfigurationManager.AppSettings.Item("IsMatricial"))
+                If Imprimir Then
+                    oImprimeTicket.ImprimirTicket(archivoCarga, SerieCorrelativo, ConfigurationManager.AppSettings.Item("IsMatricial"))
+                End If
 
             End If
 

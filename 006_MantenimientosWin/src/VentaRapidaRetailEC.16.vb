@@ -400,9 +400,9 @@ Partial Public Class VentaRapidaRetailEC
 
                 ElseIf cm("codigo_forma_pagoventa") = "001" And cm("codigo_moneda") = "02" Then
                     ' Foreign-currency cash (currency 02) shows the amount tendered in parentheses
-                    ' after the label. The converted total is padded to preciounitDetallis, not
-                    ' totaldetallis.
-                    archivo.WriteLine((cm("abreviado") & "(" & Format(cm("importe"), "n") & ")").ToString.PadLeft(espacioFormaPago) + "  " + Format(cm("importe_total"), "n").PadLeft(preciounitDetallis))
+                    ' after the label. The converted total is padded to totaldetallis, like the
+                    ' other totals.
+                    archivo.WriteLine((cm("abreviado") & "(" & Format(cm("importe"), "n") & ")").ToString.PadLeft(espacioFormaPago) + "  " + Format(cm("importe_total"), "n").PadLeft(totaldetallis))
 
                 ElseIf cm("codigo_forma_pagoventa") = "001" And cm("codigo_moneda") = "01" Then
                     archivo.WriteLine(cm("abreviado").ToString.PadLeft(espacioFormaPago) + "  " + Format(cm("importe_total"), "n").PadLeft(totaldetallis))
@@ -783,7 +783,7 @@ Partial Public Class VentaRapidaRetailEC
                     ' Shell returns without waiting for the print command, so the fixed
                     ' three-second pause keeps this method from returning while the copy to the
                     ' port is still running. The file is sent only when Imprimir is True; the
-                    ' electronic path below prints regardless of it.
+                    ' electronic path below follows the same flag.
                     Shell("print /d:" & ConfigurationManager.AppSettings("puerto_impresion_pos") + " " + Chr(34) & vNuevoNombre & Chr(34), AppWinStyle.Hide)
                     System.Threading.Thread.Sleep(3000)
                 End If
@@ -809,7 +809,9 @@ Partial Public Class VentaRapidaRetailEC
                         LiberarMemoria.Liberar()
                     End If
                 End If
-                print.ImprimirTicket(vNuevoNombre, nrodocfactcx, ConfigurationManager.AppSettings("IsMatricial"), 0)
+                If Imprimir Then
+                    print.ImprimirTicket(vNuevoNombre, nrodocfactcx, ConfigurationManager.AppSettings("IsMatricial"), 0)
+                End If
                 LiberarMemoria.Liberar()
 
             End If
