@@ -122,7 +122,7 @@ Partial Public Class VentaRapidaRetailFormaPago
 
             Dim Tabla_FPV_Row As DataRow
             Tabla_FPV_Row = Tabla_FPV.NewRow
-            Tabla_FPV_Row("secuencia_movimiento") = Tabla_FPV.Rows.Count + 1
+            Tabla_FPV_Row("movimiento") = Siguiente_Movimiento()
             Tabla_FPV_Row("codigo_forma_pagoventa") = Codigo_Forma_PagoVenta
             Tabla_FPV_Row("codigo_moneda") = "01"
             Tabla_FPV_Row("forma_pagoventa") = Forma_PagoVenta & " " & System.Configuration.ConfigurationManager.AppSettings("moneda_mn")
