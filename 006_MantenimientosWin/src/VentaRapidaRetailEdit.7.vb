@@ -98,7 +98,7 @@ Partial Public Class VentaRapidaRetailEdit
             ElseIf System.Configuration.ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") And System.Configuration.ConfigurationManager.AppSettings("IsMatricial").Equals("1") Then
                 fileName.WriteLine(("Maq.Regist.Nro         : " & System.Configuration.ConfigurationManager.AppSettings("serie_impresora_pos")).PadRight(long_linea))
                 fileName.WriteLine(("N. Crédito Electrónica : " & Prefijo_Doc & BE.Numero_Serie & "-" & Format(Val(BE.Numero_Documento), "0000000")).PadRight(long_linea))
-                TI = tserie & Format(BE.Numero_Serie, "000") & "-" & Format(Val(BE.Numero_Documento), "0000000")
+                TI = Prefijo_Doc & Format(BE.Numero_Serie, "000") & "-" & Format(Val(BE.Numero_Documento), "0000000")
 
                 fileName.WriteLine(("Fecha         : " & BE.Fecha.Date).PadRight(long_linea))
 
