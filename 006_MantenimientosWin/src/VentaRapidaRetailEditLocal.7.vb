@@ -90,7 +90,7 @@ Partial Public Class VentaRapidaRetailEditLocal
                 If System.Configuration.ConfigurationManager.AppSettings("IsFacElectronica").Equals("1") And System.Configuration.ConfigurationManager.AppSettings("IsMatricial").Equals("1") Then
                     objStreamWriter.WriteLine(("Maq.Regist.Nro         : " & System.Configuration.ConfigurationManager.AppSettings("serie_impresora_pos")).PadRight(NroLineas))
                     objStreamWriter.WriteLine(("N. Crédito Electrónica : " & letraDoc & BE.Numero_Serie & "-" & Format(Val(BE.Numero_Documento), "0000000")).PadRight(NroLineas))
-                    x = serieDoc & Format(BE.Numero_Serie, "000") & "-" & Format(Val(BE.Numero_Documento), "0000000")
+                    x = letraDoc & Format(BE.Numero_Serie, "000") & "-" & Format(Val(BE.Numero_Documento), "0000000")
                     objStreamWriter.WriteLine(("Fecha         : " & BE.Fecha.Date).PadRight(NroLineas))
                     Select Case BE.tipo_notacredito
                         Case 1
