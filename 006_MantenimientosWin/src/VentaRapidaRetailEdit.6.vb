@@ -18,7 +18,7 @@ Partial Public Class VentaRapidaRetailEdit
             'NRO DE SERIE
             Dim oMPrinter As New SPM.ImprimirTicket
             Dim NumeroSerieTicket As String = String.Empty
-            Dim tipodoc, txtcomprobante As String
+            Dim tipodoc As String, txtcomprobante As String = String.Empty
 
             With BE
 

@@ -23,7 +23,7 @@ Partial Public Class VentaRapidaRetailEditLocal
         Try
             Dim Print_Tck As New SPM.ImprimirTicket
             Dim cur_cod As String = String.Empty
-            Dim cur_str As String
+            Dim cur_str As String = String.Empty
             Dim sumacant As Integer
             Dim Donacion As Integer = 0
             Select Case BE.Codigo_Documento
