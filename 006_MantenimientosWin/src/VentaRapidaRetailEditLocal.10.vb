@@ -21,16 +21,18 @@ Partial Public Class VentaRapidaRetailEditLocal
         If BE.Codigo_Documento = "003" Or BE.Codigo_Documento = ConfigurationManager.AppSettings("doc_ticket_notacredito") Then
             BE_Kardex.Codigo_Documento = "007"
             BE_Kardex.IdMovimiento = CInt(ConfigurationManager.AppSettings("mov_ing_dev_venta_pos"))
+            BE_Kardex.Glosa = "INGRESO POR DEVOLUCION "
+            BE_Kardex.Tipo_movimiento = "E"
         Else
             BE_Kardex.Codigo_Documento = ConfigurationManager.AppSettings("doc_part_sal_pos")
             BE_Kardex.IdMovimiento = CInt(ConfigurationManager.AppSettings("mov_sal_venta_pos"))
+            BE_Kardex.Glosa = "SALIDA POR VENTA "
+            BE_Kardex.Tipo_movimiento = "S"
         End If
 
 
-        BE_Kardex.Glosa = "SALIDA POR VENTA "
         BE_Kardex.Fecha = BE.Fecha
         BE_Kardex.IdPersona = Aux_Codigo
-        BE_Kardex.Tipo_movimiento = "S"
         BE_Kardex.Codigo_Moneda = "01"
 
         Dim i As Integer = 0
