@@ -272,6 +272,42 @@ Public Class PantallasComprasInventarioTests
         Assert.Equal("05", Compra_Solicitud_BL.Obtener_Cabecera(id).Codigo_Estado)
     End Sub
 
+    ''' <summary>Bandeja Aprobación SC: Desaprobar answered Sí whose observation is closed with Salir leaves the request in the tray, not rejected.</summary>
+    <Fact>
+    Public Sub SolicitudNoSeDesapruebaSinSuObservacion()
+        Dim id = Compra_Solicitud_BL.Nuevo(New Compra_Solicitud_BE With {.Fecha_Solicitud = Today, .Detalles = New List(Of Compra_Solicitud_BE.DetalleBE) From {
+                                           New Compra_Solicitud_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad_Solicitada = 2, .IdAlmacen = 1}}}, Nothing)
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of Motivo_Referencia).ToList()
+                                       f.Salir()
+                                   Next
+                               End Sub
+            t.Start()
+            Confirmando(Sub()
+                            Using pantalla As New bandejaAprobacionSC
+                                pantalla.Show()
+                                Esperar(Function() Ctl(pantalla, "gcCabecera").DataSource IsNot Nothing)
+                                Dim tb = DirectCast(Ctl(pantalla, "gcCabecera").DataSource, DataTable)
+                                Ctl(pantalla, "gvCabecera").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idsolicitud = " & id)(0))
+                                Ctl(pantalla, "btnDesaprobar").PerformClick()
+                            End Using
+                        End Sub)
+        End Using
+        Assert.Single(Compra_Solicitud_BL.aprobacionesPedientesPorUsuario("ADMIN").Select("idsolicitud=" & id))
+    End Sub
+
+    ''' <summary>Grupo de Aprobaciones (aprobaciones): Actualizar clicked while the list its opening started still loads, the list loads.</summary>
+    <Fact>
+    Public Sub GruposDeAprobacionSeListanAunqueActualizarSeRepita()
+        Using pantalla As New aprobaciones
+            pantalla.Show()
+            Ctl(pantalla, "btnActualizar").PerformClick()
+            Esperar(Function() Ctl(pantalla, "GridControl1").DataSource IsNot Nothing AndAlso Not Ctl(pantalla, "BackgroundWorker1").IsBusy)
+            Assert.True(DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Count > 0)
+        End Using
+    End Sub
+
     ''' <summary>Saldo Inicial del Producto (220): a saved balance whose quantity alone is changed (30 at 12.50) is saved with the total cost of the
     ''' new quantity, 375.00 (it kept the old total, 312.50).</summary>
     <Fact>

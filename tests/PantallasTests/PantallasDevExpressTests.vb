@@ -199,6 +199,24 @@ Public Class PantallasDevExpressTests
         End Using
     End Sub
 
+    ''' <summary>Tallas y Colores of a development order with its size, colour and quantity saved: with the colour unticked, Agregar is refused,
+    ''' and Grabar then keeps the order's size, colour and quantity as the grid still shows them.</summary>
+    <Fact>
+    Public Sub TallasYColoresRechazadoAgregarGrabaLoQueMuestra()
+        Dim BE As New OrdenDesarrollo_BE With {.codigo = "OD-" & Now.Ticks, .descripcion = "CASACA", .unidades = 30, .FECHA_CREACION = Now}
+        Assert.True(TelviZo.BusinessLogic.OrdenDesarrollo_BL.Nuevo(BE, New foto_produccion_be With {.image = New Byte() {137, 80, 78, 71}}))
+        TelviZo.BusinessLogic.TallasyColores_BL.Actualizar(New System.Collections.Generic.List(Of TallasyColores_BE) From {New TallasyColores_BE With {.idod = BE.idod, .idcolor = 1, .idtalla = 3, .cantidad = 5}},
+            BE.idod, TelviZo.BusinessLogic.TallasyColores_BL.Lista_Todos_Tallas(0).Select("idtalla = 3"), TelviZo.BusinessLogic.TallasyColores_BL.Lista_Todos_Colores(0).Select("idcolor = 1"))
+        Using pantalla As New tallasycolores With {.Id_Registro = BE.idod}
+            pantalla.Show()
+            DirectCast(Ctl(pantalla, "gcColores").DataSource, DataTable).Select("idcolor = 1")(0)("ok") = False
+            Ctl(pantalla, "btnAgregar").PerformClick()
+            Ctl(pantalla, "btnGrabar").PerformClick()
+        End Using
+        Assert.Equal("1 3 5", Convert.ToString(Ejecutar("SELECT string_agg(x.idcolor || ' ' || x.idtalla || ' ' || x.cantidad, ';') FROM orden_desarrollo_talla_color x " &
+                                       "JOIN orden_desarrollo_color c ON c.idod = x.idod AND c.idcolor = x.idcolor JOIN orden_desarrollo_talla t ON t.idod = x.idod AND t.idtalla = x.idtalla WHERE x.idod = @od", "@od", BE.idod)))
+    End Sub
+
     <Fact>
     Public Sub StockALaFechaListaSinLineaElegida()
         Using pantalla As New StockFecha

@@ -73,4 +73,17 @@ Public Class PantallasHelpDeskTests
         End Using
     End Sub
 
+    ''' <summary>Help Desk > Reporte Version Tiendas > Traer Info de las Tiendas: once the fetch ends the grid shows the stores' versions.</summary>
+    <Fact>
+    Public Sub Traer_info_de_las_tiendas_muestra_sus_versiones()
+        Using pantalla As New VersionesTienda
+            pantalla.Show()
+            Ctl(pantalla, "btnTraerInfoTiendas").PerformClick()
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
+            Dim tabla = TryCast(Ctl(pantalla, "gcDetalle").DataSource, DataTable)
+            Assert.NotNull(tabla)
+            Assert.NotEmpty(tabla.Select("IPTIENDA = '127.0.0.1' AND TIENDA = 'SEDE PRINCIPAL'"))
+        End Using
+    End Sub
+
 End Class

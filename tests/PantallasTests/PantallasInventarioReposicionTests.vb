@@ -256,6 +256,18 @@ Public Class PantallasInventarioReposicionTests
         End Try
     End Sub
 
+    ''' <summary>Aceptar of the transformation's order lines (VisorDetelleOrden, Buscar Servicio) pressed while the lines still load does not
+    ''' fail, and the lines, once loaded, are shown.</summary>
+    <Fact>
+    Public Sub AceptarDelVisorDeOrdenesMientrasCargaNoFalla()
+        Using visor As New VisorDetelleOrden
+            visor.Show()
+            Ctl(visor, "btnAceptar").PerformClick()
+            Terminado(Ctl(visor, "BackgroundWorker1"))
+            Assert.IsType(Of DataTable)(Ctl(visor, "gcProductos").DataSource)
+        End Using
+    End Sub
+
     ''' <summary>Nuevo Salida on a type 1 transfer (Transferencias, TransferenciasTiendas) and on a type 2 one (DevolucionCD) writes its exit with the
     ''' warehouse transfer's exit movement.</summary>
     <Fact>

@@ -109,6 +109,83 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>The quick sale's payment dialog with cash in soles and in dollars: the soles line deleted (Eliminar, Sí), paid again and deleted
+    ''' again, the dollars line stays. A new line was numbered with the lines' count plus one, the dollars line's number after a deletion, and
+    ''' Eliminar deletes every line of the number it deletes.</summary>
+    <Fact>
+    Public Sub Cobro_de_venta_rapida_elimina_solo_el_pago_elegido()
+        Using pantalla As New VentaRapidaRetailFormaPago With {.Cambiar_FPV = True, .Flag_Venta_Rapida = True, .S_Total = 100, .Tipo_Cambio = 3.75D,
+                .Tabla_FPV = TelviZo.BusinessLogic.DocumentoVenta_BL.Listar_Todos_Movimientos(0, Date.MinValue, Date.MinValue)}
+            pantalla.Show()
+            Dim vista As DevExpress.XtraGrid.Views.Grid.GridView = Ctl(pantalla, "GridView1")
+            Dim eliminarSoles = Sub()
+                                    vista.FocusedRowHandle = pantalla.Tabla_FPV.Rows.IndexOf(pantalla.Tabla_FPV.Select("codigo_forma_pagoventa = '001' AND codigo_moneda = '01'").Single())
+                                    Confirmando(Sub() pantalla.EliminarFPV())
+                                End Sub
+            pantalla.EfectivoSoles_Actualizar(10)
+            pantalla.EfectivoDolares_Actualizar(2)
+            eliminarSoles()
+            pantalla.EfectivoSoles_Actualizar(10)
+            eliminarSoles()
+            Assert.Equal("001 02 2", String.Join("|", pantalla.Tabla_FPV.Rows.Cast(Of DataRow).Select(Function(r) r("codigo_forma_pagoventa") & " " & r("codigo_moneda") & " " & CDec(r("importe")).ToString("0"))))
+        End Using
+    End Sub
+
+    ''' <summary>The quick sale's payment dialog given two vouchers of the customer (Vale, its number, Aceptar), then the second one again: each
+    ''' voucher is a line with its id, and the second one is refused the second time. The second voucher was added to the first one's line
+    ''' without its id, so it was taken again and the sale redeemed it twice.</summary>
+    <Fact>
+    Public Sub Cobro_de_venta_rapida_no_toma_dos_veces_el_mismo_vale()
+        Dim vales = Enumerable.Range(1, 2).Select(Function(i) New ValesConsumo_BE With {.idpersona = 3, .acreedor = "PEREZ GOMEZ JUAN", .importe = 20, .idmotivo = 1,
+            .fecha_emision = Today, .fecha_caducidad = Today.AddMonths(1), .flag_automatico = "N", .cantidad_vales = 1, .numero_vale = "8" & i & (Now.Ticks Mod 100000000)}).ToList()
+        For Each vale In vales
+            Assert.True(TelviZo.BusinessLogic.ValesConsumo_BL.nuevo(vale))
+        Next
+        Using pantalla As New VentaRapidaRetailFormaPago With {.Cambiar_FPV = True, .Flag_Venta_Rapida = True, .S_Total = 100, .idPersona = 3,
+                .TBFormaPagoVenta = New TelviZo.BusinessLogic.FormaPagoComercial_BL().Listar_Todos(),
+                .Tabla_FPV = TelviZo.BusinessLogic.DocumentoVenta_BL.Listar_Todos_Movimientos(0, Date.MinValue, Date.MinValue)}
+            pantalla.Show()
+            For Each numero In {vales(0).numero_vale, vales(1).numero_vale, vales(1).numero_vale}
+                Using t As New Timer With {.Interval = 200}
+                    AddHandler t.Tick, Sub()
+                                           For Each f In Application.OpenForms.OfType(Of ValesConsumoPos).ToList()
+                                               Ctl(f, "txtNumero").EditValue = numero
+                                               f.Aceptar()
+                                           Next
+                                       End Sub
+                    t.Start()
+                    Ctl(pantalla, "btnVale").Checked = True
+                End Using
+            Next
+            Dim lineas = pantalla.Tabla_FPV.Select("codigo_forma_pagoventa = '012'")
+            Assert.Equal(vales.Select(Function(v) v.idvale), lineas.Select(Function(r) CInt(r("idvale"))))
+            Assert.Equal(40D, lineas.Sum(Function(r) CDec(r("importe_total"))))
+        End Using
+    End Sub
+
+    ''' <summary>The quick sale's payment dialog with 2 dollars in cash and a payroll deduction of 40 on a total of 100: the deduction's amount
+    ''' edited in the grid to 70, which is owed, is taken, and the dollars line keeps its 2 dollars. The check of an amount over what is owed
+    ''' compared the edited amount with each line in turn, so it was refused on the dollars line, which was set to its total in soles.</summary>
+    <Fact>
+    Public Sub Cobro_de_venta_rapida_edita_el_importe_de_un_pago_sin_tocar_los_otros()
+        Using pantalla As New VentaRapidaRetailFormaPago With {.Cambiar_FPV = True, .Flag_Venta_Rapida = True, .S_Total = 100, .Tipo_Cambio = 3.75D,
+                .Tabla_FPV = TelviZo.BusinessLogic.DocumentoVenta_BL.Listar_Todos_Movimientos(0, Date.MinValue, Date.MinValue)}
+            pantalla.Show()
+            pantalla.EfectivoDolares_Actualizar(2)
+            pantalla.VentaPersonal_Actualizar(40)
+            pantalla.Validar_Panel_Cobranza()
+            Dim vista As DevExpress.XtraGrid.Views.Grid.GridView = Ctl(pantalla, "GridView1")
+            Dim deduccion = pantalla.Tabla_FPV.Rows.IndexOf(pantalla.Tabla_FPV.Select("codigo_forma_pagoventa = 'VP'").Single())
+            vista.FocusedRowHandle = deduccion
+            ' The amount typed in its column (colImp_FPV; the stand-in grid names the first column of the field, GridColumn14, in its event).
+            pantalla.Tabla_FPV.Rows(deduccion)("importe") = 70D
+            GetType(VentaRapidaRetailFormaPago).GetMethod("GridView1_CellValueChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(pantalla,
+                {vista, New DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs(deduccion, Ctl(pantalla, "colImp_FPV"), 70D)})
+            Assert.Equal(2D, CDec(pantalla.Tabla_FPV.Select("codigo_forma_pagoventa = '001'").Single()("importe")))
+            Assert.Equal(70D, CDec(pantalla.Tabla_FPV.Select("codigo_forma_pagoventa = 'VP'").Single()("importe_total")))
+        End Using
+    End Sub
+
     ''' <summary>A Convenio taken in the quick sale (cbConvenios, a promotion of the engine with its agreement) gives the sale's product line the
     ''' agreement's discount.</summary>
     <Fact>
@@ -218,6 +295,40 @@ Public Class PantallasPuntoVentaTests
         End Try
     End Sub
 
+    ''' <summary>A promotion with a cap on its discount (TOPEMAXIMO) in the Ecuador quick sale: a line whose discount passes the cap gets the
+    ''' capped percentage, and a cheaper line after it the promotion's own (the cap rewrote the promotion's percentage for the lines after it).</summary>
+    <Fact>
+    Public Sub Venta_rapida_EC_el_tope_de_una_linea_no_rebaja_la_promocion_de_la_siguiente()
+        Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL
+        Dim caro = "PT" & (Now.Ticks Mod 100000000).ToString, barato = caro & "B"
+        Dim temporada = CInt(Ejecutar("SELECT MIN(i.iditem) FROM caracteristica c JOIN caracteristica_item i ON i.idcaracteristica = c.idcaracteristica WHERE c.identificador = 'TEMPORADAS'"))
+        For Each codigo In {caro, barato}
+            Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_categoria, codigo_linea, precio, codigo_estado) VALUES (@c, 'PRODUCTO CON TOPE', '01', 1, 1, @p, '01')", "@c", codigo, "@p", If(codigo = caro, 200, 100))
+            Ejecutar("INSERT INTO producto_caracteristica (codigo_producto, idcaracteristica, iditem) SELECT @c, idcaracteristica, iditem FROM caracteristica_item WHERE iditem = @t", "@c", codigo, "@t", temporada)
+            Ejecutar("INSERT INTO almacen_saldo (idalmacen, codigo_producto, saldo) VALUES (1, @c, 5)", "@c", codigo)
+        Next
+        Dim BE = PromocionDeTemporada(BL, "TOPE PRUEBA ", temporada, 25)
+        Ejecutar("UPDATE motor_promocion SET topemaximo = 30 WHERE idmotor = @m", "@m", BE.IDMOTOR)
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla As VentaRapidaRetailEC = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetailEC"))
+                Ctl(pantalla, "busGeneral").Codigo = caro
+                Ctl(pantalla, "busGeneral").Codigo = barato
+                Dim lineas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable)
+                Assert.Equal(15D, CDec(lineas.Select("codigo_producto = '" & caro & "'").Single()("porc_descuento")))
+                Assert.Equal(25D, CDec(lineas.Select("codigo_producto = '" & barato & "'").Single()("porc_descuento")))
+            End Using
+        Finally
+            BL.Eliminar(BE.IDMOTOR)
+            For Each codigo In {caro, barato}
+                Ejecutar("DELETE FROM almacen_saldo WHERE codigo_producto = @c", "@c", codigo)
+                Ejecutar("DELETE FROM producto_caracteristica WHERE codigo_producto = @c", "@c", codigo)
+                Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", codigo)
+            Next
+        End Try
+    End Sub
+
     ''' <summary>The same promotion of the season VERANO in Venta Rápida (93): the seeded jean of that season gets its discount, a product of no
     ''' season none (the sale's lines gave the promotion no season to compare, so the jean got 0%).</summary>
     <Fact>
@@ -238,6 +349,57 @@ Public Class PantallasPuntoVentaTests
             End Using
         Finally
             BL.Eliminar(BE.IDMOTOR)
+        End Try
+    End Sub
+
+    ''' <summary>Two "Descuento 2do Producto" promotions in force, one on the jeans' line (50% off the second) and one on the shirts' line (20%),
+    ''' in the quick sale (Peru and Ecuador) with two jeans and two shirts: picked (Dsc 2do Pro), the second unit of each pair takes its
+    ''' promotion's discount. Each promotion cleared the marks of the ones before it, so only the last one's pair was discounted.</summary>
+    <Theory>
+    <InlineData("VentaRapidaRetail")>
+    <InlineData("VentaRapidaRetailEC")>
+    Public Sub Venta_rapida_descuenta_el_segundo_producto_de_cada_promocion(formulario As String)
+        Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL, Tipos As New TelviZo.BusinessLogic.TipoPromocion_BL
+        Dim Tipo As New TelviZo.BusinessEntities.TipoPromocion_BE With {.Tipo_Promocion = "Descuento 2do Producto", .Glosa = "2DO PRUEBA"}
+        Assert.True(Tipos.nuevo(Tipo))
+        Dim producto = "PL" & (Now.Ticks Mod 100000000).ToString
+        Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_categoria, codigo_linea, codigo_padre, precio, codigo_estado) VALUES (@c, 'CAMISA DE PRUEBA', '01', 1, 2, @c, 50, '01')", "@c", producto)
+        Ejecutar("INSERT INTO almacen_saldo (idalmacen, codigo_producto, saldo) VALUES (1, @c, 5)", "@c", producto)
+        Dim promociones As New List(Of Integer)
+        Try
+            For Each regla In {New Integer() {1, 1, 50}, New Integer() {1, 2, 20}}
+                Dim BE As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = "2DO PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = Tipo.IdTipo_Promocion,
+                    .CODIGO_ESTADO = "01", .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1)}
+                Dim Parametros = BL.TraerParametros(0), Primeros = BL.TraerCategoriasLineas(0), Segundos = BL.TraerCategoriasLineas2(0), Sucursales = BL.TraerSucursales(0)
+                Dim p = Parametros.NewRow()
+                p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_CATEGORIAS") = "S" : p("FLAG_CATEGORIAS2") = "S" : p("FLAG_TEMPORADAS") = "N" : p("FLAG_LISTA_PRECIO_OFERTA") = "L"
+                Parametros.Rows.Add(p)
+                Dim l = Primeros.NewRow() : l("SECUENCIA") = 1 : l("IDCATEGORIA") = regla(0) : l("IDLINEA") = regla(1) : Primeros.Rows.Add(l)
+                Dim l2 = Segundos.NewRow() : l2("SECUENCIA") = 1 : l2("IDCATEGORIA") = regla(0) : l2("IDLINEA") = regla(1) : l2("DESCUENTO") = regla(2) : Segundos.Rows.Add(l2)
+                Sucursales.Rows.Add(0, 1, 1)
+                Assert.True(BL.Nuevo(BE, Parametros, BL.TraerParametrosCaracteristicas(0, 0), Sucursales, Primeros, BL.TraerDNI(0), BL.TraerConvenios(0), BL.TraerMarcas(0),
+                                     BL.TraerProductos(0), BL.TraerProductosListaNegra(0), BL.TraerCombo(0), BL.TraerGrupo(0), Segundos, BL.TraerProductos2(0), BL.TraerFormaPago(0)))
+                promociones.Add(BE.IDMOTOR)
+            Next
+            Using principal As New Principal
+                principal.Show()
+                Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = formulario))
+                For Each codigo In {"1000100001", "1000100001", producto, producto}
+                    Ctl(pantalla, "busGeneral").Codigo = codigo
+                Next
+                Dim radio As DevExpress.XtraEditors.RadioGroup = Ctl(pantalla, "RadioGroupPromociones")
+                radio.SelectedIndex = radio.Properties.Items.Cast(Of DevExpress.XtraEditors.Controls.RadioGroupItem)().ToList().FindIndex(Function(x) x.Description = "Dsc 2do Pro")
+                Dim lineas = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Rows.Cast(Of DataRow)()
+                Assert.Equal(4D, lineas.Sum(Function(x) CDec(x("cantidad"))))
+                Assert.Equal(89.9D + 44.95D + 50 + 40, Math.Round(lineas.Sum(Function(x) CDec(x("importe_total"))), 2))
+            End Using
+        Finally
+            For Each id In promociones
+                BL.Eliminar(id)
+            Next
+            Tipos.eliminar(Tipo.IdTipo_Promocion)
+            Ejecutar("DELETE FROM almacen_saldo WHERE codigo_producto = @c", "@c", producto)
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = @c", "@c", producto)
         End Try
     End Sub
 
@@ -264,6 +426,49 @@ Public Class PantallasPuntoVentaTests
             End Using
         Finally
             BL.Eliminar(BE.IDMOTOR)
+            Tipos.eliminar(Tipo.IdTipo_Promocion)
+        End Try
+    End Sub
+
+    ''' <summary>Two "Compre M pague N" 3x2 promotions in Venta Rápida (93) and its Ecuador screen: one of a category and line with a single unit of its product in the sale,
+    ''' and the VERANO one with three jeans: the 3x2 is still offered and the jeans cost two (the first promotion's unit, left without a group,
+    ''' kept the count of the units grouped, so the jeans counted past three and formed no group).</summary>
+    <Fact>
+    Public Sub Venta_rapida_aplica_el_3x2_tras_otra_promocion_3x2_sin_grupo()
+        Dim BL As New TelviZo.BusinessLogic.MotorPromociones_BL, Tipos As New TelviZo.BusinessLogic.TipoPromocion_BL
+        Dim Tipo As New TelviZo.BusinessEntities.TipoPromocion_BE With {.Tipo_Promocion = "Compre M pague N", .Glosa = "3X2 PRUEBA", .Flag_mxn = "S", .Cantidad_Compra = 3, .Cantidad_Pago = 2}
+        Assert.True(Tipos.nuevo(Tipo))
+        Dim BE = PromocionDeTemporada(BL, "3X2 VERANO PRUEBA ", Verano(), 0, Tipo.IdTipo_Promocion)
+        Dim Linea As New TelviZo.BusinessEntities.MotorPromociones_BE With {.DESCRIPCION = "3X2 LINEA PRUEBA " & Now.Ticks, .IDTIPO_PROMOCION = Tipo.IdTipo_Promocion, .CODIGO_ESTADO = "01",
+            .FECHA_INICIO = Today, .FECHA_FIN = Today.AddDays(1)}
+        Dim Parametros = BL.TraerParametros(0)
+        Dim p = Parametros.NewRow()
+        p("IDMOTOR_PARAMETRO") = 1 : p("FLAG_CATEGORIAS") = "S"
+        Parametros.Rows.Add(p)
+        Dim Sucursales = BL.TraerSucursales(0)
+        Sucursales.Rows.Add(0, 1, 1)
+        Dim Lineas = BL.TraerCategoriasLineas(0)
+        Lineas.Rows.Add(0, 1, 2, 1, 0)
+        Assert.True(BL.Nuevo(Linea, Parametros, BL.TraerParametrosCaracteristicas(0, 0), Sucursales, Lineas, BL.TraerDNI(0), BL.TraerConvenios(0), BL.TraerMarcas(0),
+                             BL.TraerProductos(0), BL.TraerProductosListaNegra(0), BL.TraerCombo(0), BL.TraerGrupo(0), BL.TraerCategoriasLineas2(0), BL.TraerProductos2(0), BL.TraerFormaPago(0)))
+        Try
+            For Each formulario In {"VentaRapidaRetail", "VentaRapidaRetailEC"}
+                Using principal As New Principal
+                    principal.Show()
+                    Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = formulario))
+                    Ctl(pantalla, "busGeneral").Codigo = "2000100001"
+                    For i = 1 To 3
+                        Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                    Next
+                    Dim promociones As DevExpress.XtraEditors.RadioGroup = Ctl(pantalla, "RadioGroupPromociones")
+                    promociones.SelectedIndex = promociones.Properties.Items.Cast(Of DevExpress.XtraEditors.Controls.RadioGroupItem)().ToList().FindIndex(Function(x) x.Description = "3x2")
+                    Dim jeans = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & Venta.Producto & "'")
+                    Assert.Equal(2 * 89.9D, Math.Round(jeans.Sum(Function(l) CDec(l("importe_total"))), 2))
+                End Using
+            Next
+        Finally
+            BL.Eliminar(BE.IDMOTOR)
+            BL.Eliminar(Linea.IDMOTOR)
             Tipos.eliminar(Tipo.IdTipo_Promocion)
         End Try
     End Sub
@@ -522,6 +727,54 @@ Public Class PantallasPuntoVentaTests
             Assert.True(CDec(linea("precio_unitario")) > 0)
             Assert.Equal(CDec(linea("importe_total")), CDec(linea("cantidad")) * CDec(linea("precio_unitario")))
             Assert.True(CDec(linea("importe_impuesto")) > 0)
+        End Using
+    End Sub
+
+    ''' <summary>Scanning a product that is already a line of the quick sale raises its quantity and keeps the global discounts' look-up
+    ''' with its rows (the placeholder at least): every scan emptied the table bound to it, which only a new line rebuilt.</summary>
+    <Theory>
+    <InlineData("VentaRapidaRetail")>
+    <InlineData("VentaRapidaRetailEC")>
+    Public Sub Venta_rapida_conserva_los_descuentos_globales_al_repetir_un_producto(ByVal formulario As String)
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = formulario))
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            Assert.Equal(2D, CDec(CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Select("codigo_producto = '" & Venta.Producto & "'").Single()("cantidad")))
+            Assert.NotEmpty(CType(Ctl(pantalla, "cbDescuentosGlobales").Properties.DataSource, DataTable).Rows)
+        End Using
+    End Sub
+
+    ''' <summary>An automatic voucher whose caducidad is today (a date, at midnight, as the voucher screen saves it) still offers the quick
+    ''' sale's payment with vouchers (rgPagaCon, btnVale), here before a voucher already expired: only the last voucher was judged, and
+    ''' against the time of day, so a voucher on its last day was taken as expired.</summary>
+    <Theory>
+    <InlineData("VentaRapidaRetail")>
+    <InlineData("VentaRapidaRetailEC")>
+    Public Sub Venta_rapida_ofrece_el_pago_con_vales_el_ultimo_dia_del_vale(ByVal formulario As String)
+        Dim vales = New TelviZo.BusinessLogic.ValeAutomatico_BL().ValesAutomaticosVigentes(CInt(ConfigurationManager.AppSettings("idsucursal"))).Clone()
+        For Each caducidad In {Today, Today.AddDays(-1)}
+            Dim vale = vales.NewRow()
+            vale("fecha_emision_vale") = Today.AddDays(-30) : vale("fecha_caducidad_vale") = caducidad : vale("restricciones") = ""
+            vales.Rows.Add(vale)
+        Next
+        ' What Principal hands the quick sale opened from the menu, with these vouchers.
+        Using pantalla As Form = Activator.CreateInstance(GetType(Principal).Assembly.GetType("Mantenimientos.Win." & formulario))
+            Dim venta As Object = pantalla
+            venta.TBTarjeta = New TelviZo.BusinessLogic.FormaPagoComercial_BL().Listar_Todos_Tarjetas_Credito()
+            venta.TBValesAutomaticos = vales
+            venta.TBValesXAplicar = New DataTable
+            venta.TBValesXAplicarCategoria = New DataTable
+            venta.TBValesXAplicarTemporada = New DataTable
+            venta.BEParametrosPuntos = New TelviZo.BusinessLogic.ParametrosPuntos_BL().traerParametros()
+            venta.TBFormaPagoVenta = New TelviZo.BusinessLogic.FormaPagoComercial_BL().Listar_Todos()
+            venta.TBLiquidaciones = New TelviZo.BusinessLogic.Liquidaciones_BL().traerProductosVigentes(ConfigurationManager.AppSettings("idsucursal"))
+            venta.TBPromociones = New TelviZo.BusinessLogic.MotorPromociones_BL().TraerCampaniasVigentes()
+            pantalla.Show()
+            Application.DoEvents()
+            Assert.True(CType(Ctl(pantalla, "rgPagaCon"), Control).Visible)
+            Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, CType(Ctl(pantalla, "btnVale"), DevExpress.XtraBars.BarItem).Visibility)
         End Using
     End Sub
 
@@ -805,6 +1058,31 @@ Public Class PantallasPuntoVentaTests
         Assert.Contains("Fecha Ref : " & fecha.ToString("dd/MM/yyyy"), File.ReadAllText(ticket.FullName))
     End Sub
 
+    ''' <summary>A saved sale reopened in VentaRapidaRetailEdit (as Contabilizar Ventas opens it) and VentaRapidaRetailEditLocal (menu 95) takes the
+    ''' customer picked after typing letters on the on-screen keypad (flag_touch_panel True, Cliente, the keypad's Ent): the finder answered under a
+    ''' search kind that the screens' handler did not take, so the sale kept its customer.</summary>
+    <Fact>
+    Public Sub Venta_reabierta_toma_el_cliente_buscado_con_el_teclado_en_pantalla()
+        Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), Nothing, Nothing)
+        ConfigurationManager.AppSettings.Set("flag_touch_panel", "True")
+        Try
+            For Each pantalla As Form In {New VentaRapidaRetailEdit With {.Codigo_Movimiento_Caja = id, .Codigo_documento = "03"},
+                                          New VentaRapidaRetailEditLocal With {.Codigo_Movimiento_Caja = id, .Codigo_documento = "03"}}
+                Using pantalla
+                    pantalla.Show()
+                    Ctl(pantalla, "btnCliente").Checked = True
+                    Dim letras As UC_Letras = Ctl(pantalla, "UcLetras")
+                    letras.EditValue = "CLIENTE"
+                    letras.Ent()
+                    Ctl(pantalla, "busGeneral").Codigo = "15"
+                    Assert.Equal("CLIENTE DEMO S.A.C.", Ctl(pantalla, "DockPanel2").Text)
+                End Using
+            Next
+        Finally
+            ConfigurationManager.AppSettings.Set("flag_touch_panel", "False")
+        End Try
+    End Sub
+
     ''' <summary>A quick sale's pre-printed Factura (001, doc_factura_manual) reopened in VentaRapidaRetailEditLocal (menu 95) offers Vista Previa,
     ''' which previews it with its line, its amount positive as the total (its stock exit's row gave no codigo_documento, which stopped the preview).</summary>
     <Fact>
@@ -870,6 +1148,26 @@ Public Class PantallasPuntoVentaTests
         End Try
         Dim ticket = Directory.GetFiles(Path.Combine(ConfigurationManager.AppSettings("ruta_impresion_pos"), "impresora"), BE.Documento & "_*.txt").Single()
         Assert.Contains("AV. LOS OLIVOS 250 - LIMA", File.ReadAllText(ticket))
+    End Sub
+
+    ''' <summary>The Ecuador quick sale's ticket in the electronic demo store, when the cashier answers No to printing (Imprimir_Ticket with
+    ''' Imprimir False), goes to its file only, not to the ticket printer.</summary>
+    <Fact>
+    Public Sub Ticket_de_venta_rapida_EC_que_no_se_imprime_no_va_a_la_impresora()
+        Dim BE = Venta.Nueva(59, Today, "0001", Venta.Pago("001", "01", 59))
+        BE.Codigo_Documento = "068"
+        Dim impresora = Directory.CreateDirectory(Path.Combine(ConfigurationManager.AppSettings("ruta_impresion_pos"), "impresora")).FullName
+        Using principal As New Principal
+            principal.Show()
+            Dim pantalla As VentaRapidaRetailEC = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = "VentaRapidaRetailEC"))
+            Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+            BE.Idtransaccion = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(BE, Nothing, Nothing)
+            GetType(VentaRapidaRetailEC).GetField("BE", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(pantalla, BE)
+            Dim antes = Errores()
+            pantalla.Imprimir_Ticket(CStr(BE.Idtransaccion), False)
+            Assert.Empty(Errores().Except(antes))
+        End Using
+        Assert.Empty(Directory.GetFiles(impresora, "B*" & Format(BE.Numero_Serie, "000") & "-" & Format(Val(BE.Numero_Documento), "0000000") & "_*.txt"))
     End Sub
 
     ''' <summary>95 (VentaRapidaRetailEditLocal) reprints an electronic quick sale with its IGV (OP. I.G.V.), which the header it loads gave as 0.</summary>
@@ -1083,6 +1381,78 @@ Public Class PantallasPuntoVentaTests
                                                            "WHERE d.referencia = @r", "@r", referencia)))
     End Sub
 
+    ''' <summary>The same sale in Venta Rápida (93) and its Ecuador screen while two cross promotions of its line's category are in force, the older
+    ''' one with a minimum the sale does not reach: the customer earns the one whose minimum the sale reaches (the amount was added up over both
+    ''' rows and judged against the last row's minimum, and the first row's promotion was recorded).</summary>
+    <Fact>
+    Public Sub Venta_rapida_gana_la_promocion_cruzada_cuyo_minimo_alcanza()
+        Dim BL As New TelviZo.BusinessLogic.PromocionesCruzadas_BL
+        Dim Promocion = Function(minimo As Decimal) New PromocionesCruzadas_BE With {.nom_promocion = "CRUZADA " & minimo & " " & Now.Ticks, .titulo = "CRUZADA",
+            .fecha_inicio = Today, .fecha_fin = Today.AddDays(1), .vigencia_inicio = Today, .vigencia_fin = Today.AddDays(30), .importe_minimo = minimo, .flag_stock_max = "S", .stock_max = 100,
+            .sucursales = New List(Of PromocionesCruzadas_BE.SucursalesBE) From {New PromocionesCruzadas_BE.SucursalesBE With {.idsucursal = CInt(ConfigurationManager.AppSettings("idsucursal"))}},
+            .categorias = New List(Of PromocionesCruzadas_BE.CategoriasBE) From {New PromocionesCruzadas_BE.CategoriasBE With {.idcategoria = 1}}}
+        For Each formulario In {"VentaRapidaRetail", "VentaRapidaRetailEC"}
+            Dim Alta = Promocion(100000), Baja = Promocion(1)
+            BL.nuevo(Alta)
+            BL.nuevo(Baja)
+            ConfigurationManager.AppSettings.Set("flag_promocion_cruzada", "True")
+            Try
+                Using t As New Timer With {.Interval = 200}
+                    AddHandler t.Tick, Sub()
+                                           For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) TypeOf x Is MensajeSimple OrElse x.GetType().Name = "MessageBoxForm").ToList()
+                                               f.Close()
+                                           Next
+                                       End Sub
+                    t.Start()
+                    Using principal As New Principal
+                        principal.Show()
+                        Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = formulario))
+                        Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                        Ctl(pantalla, "btnCliente").Checked = True
+                        Ctl(pantalla, "busGeneral").Codigo = "15"
+                        pantalla.GetType().GetField("Codigo_Documento", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(pantalla, "068")
+                        CObj(pantalla).Grabar_Documento_Venta(False)
+                    End Using
+                End Using
+            Finally
+                ConfigurationManager.AppSettings.Set("flag_promocion_cruzada", "False")
+                Ejecutar("UPDATE promocion_cruzada SET codigo_estado = '05' WHERE idpromocion_cruzada IN (@a, @b)", "@a", Alta.idpromocion_cruzada, "@b", Baja.idpromocion_cruzada)
+            End Try
+            Assert.Equal(Baja.idpromocion_cruzada, CInt(Ejecutar("SELECT string_agg(CAST(idpromocion_cruzada AS varchar), ' ') FROM promocion_cruzada_cliente WHERE idpromocion_cruzada IN (@a, @b)",
+                                                                 "@a", Alta.idpromocion_cruzada, "@b", Baja.idpromocion_cruzada)))
+        Next
+    End Sub
+
+    ''' <summary>The voucher item (Vale Consumo) of Venta Rápida (93) and of its Ecuador screen, checked in a sale to a customer paying with vouchers,
+    ''' opens the voucher dialog once; choosing products afterwards, which unchecks it, opens none (it opened again unasked, and closing it
+    ''' dropped the vouchers taken).</summary>
+    <Fact>
+    Public Sub Venta_rapida_no_reabre_los_vales_al_desmarcarlos()
+        For Each formulario In {"VentaRapidaRetail", "VentaRapidaRetailEC"}
+            Dim vales = 0
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of VentaRapidaVale)().Where(Function(x) x.Visible).ToList()
+                                           vales += 1
+                                           f.Close()
+                                       Next
+                                   End Sub
+                t.Start()
+                Using principal As New Principal
+                    principal.Show()
+                    Dim pantalla As Form = principal.Abrir(TelviZo.BusinessLogic.Menu_BL.Listar().First(Function(m) m.Formulario = formulario))
+                    Ctl(pantalla, "busGeneral").Codigo = Venta.Producto
+                    Ctl(pantalla, "btnCliente").Checked = True
+                    Ctl(pantalla, "busGeneral").Codigo = "15"
+                    Ctl(pantalla, "rgPagaCon").EditValue = "V"
+                    Ctl(pantalla, "btnVale").Checked = True
+                    Ctl(pantalla, "btnProducto").Checked = True
+                End Using
+            End Using
+            Assert.Equal(1, vales)
+        Next
+    End Sub
+
     ''' <summary>A currency exchange at the register (CambioDineroEdit new, as the closing and the menu open it): soles out, dollars in at the
     ''' rate of the settings.</summary>
     <Fact>
@@ -1280,5 +1650,23 @@ Public Class PantallasPuntoVentaTests
     Private Shared Function Verano() As Integer
         Return CInt(Ejecutar("SELECT i.iditem FROM caracteristica c JOIN caracteristica_item i ON i.idcaracteristica = c.idcaracteristica WHERE c.identificador = 'TEMPORADAS' AND i.item = 'VERANO'"))
     End Function
+
+    ''' <summary>Punto de Venta > Ventas por Vendedor (module 30): while its search loads, its dates are closed to changes; once it ends they are
+    ''' open again and the grids show what it found.</summary>
+    <Fact>
+    Public Sub Ventas_por_vendedor_cierra_las_fechas_mientras_busca()
+        Using pantalla As New VentasVendedorRDCDetalle With {.idmodulo = 30}
+            pantalla.Show()
+            Dim trabajo As System.ComponentModel.BackgroundWorker = Ctl(pantalla, "BackgroundWorker1")
+            Dim cerradas = False
+            Esperar(Function()
+                        cerradas = cerradas OrElse Not Ctl(pantalla, "deFechaInicio").Enabled
+                        Return Not trabajo.IsBusy
+                    End Function)
+            Assert.True(cerradas)
+            Assert.True(Ctl(pantalla, "deFechaInicio").Enabled)
+            Assert.IsType(Of DataTable)(Ctl(pantalla, "GridVentas4").DataSource)
+        End Using
+    End Sub
 
 End Class
