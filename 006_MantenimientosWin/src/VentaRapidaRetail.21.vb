@@ -442,15 +442,13 @@ Partial Public Class VentaRapidaRetail
                         End If
 
                     Else
-                        Dim imp_minimo As Decimal = 0
-                        Dim nombre_promocion As String = ""
                         importe_promocion = 0
 
                         For Each row As DataRow In TBPromocionesCruzadas.Rows
 
                             ' importe_fila adds up the line totals of any category of this row's
                             ' cross promotion. The first promotion won, after the price
-                            ' discount, gives the amount, minimum and name used below.
+                            ' discount, gives the amount and name used below.
                             Dim importe_fila As Decimal = 0
                             For Each rowd As DataRow In Tabla.Rows
 
@@ -465,31 +463,17 @@ Partial Public Class VentaRapidaRetail
                             ' whatever the amount.
                             If importe_fila - txtDsctoPrecio.EditValue >= row("importe_minimo") And TBPromocionesCruzadasClientes.Rows.Count = 0 Then
                                 importe_promocion = importe_fila
-                                imp_minimo = row("importe_minimo")
-                                nombre_promocion = row("nom_promocion")
+                                nomPromoC = row("nom_promocion")
                                 indicePromocion = TBPromocionesCruzadas.Rows.IndexOf(row)
                                 i_promocion_cruzada = True
                                 nroPromocionesCruzadas = 1
-                                nomPromoC = row("nom_promocion")
                                 Exit For
                             End If
                         Next
 
                         importe_promocion -= txtDsctoPrecio.EditValue
 
-                        If i_promocion_cruzada Then
-
-                            'primercaso solo puede haber 01 y debe superar el valor mínimo
-                            i_promocion_cruzada = True
-                            nroPromocionesCruzadas = 1
-                            nomPromoC = nombre_promocion
-
-                        Else
-                            i_promocion_cruzada = False
-                            nroPromocionesCruzadas = 0
-                            nomPromoC = nombre_promocion
-
-                        End If
+                        If Not i_promocion_cruzada Then nroPromocionesCruzadas = 0
 
                         If nroPromocionesCruzadas = 1 Then
                             Dim mensaje As New MensajeSimple

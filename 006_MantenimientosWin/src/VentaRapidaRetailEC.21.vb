@@ -408,8 +408,6 @@ Partial Public Class VentaRapidaRetailEC
                         End If
 
                     Else
-                        Dim importe_minimo As Decimal = 0
-                        Dim nombrePromo As String = ""
                         ' importe_promocion is form-level. It is reset here and then takes the
                         ' lines of any category of the first promotion that is won.
                         importe_promocion = 0
@@ -423,31 +421,20 @@ Partial Public Class VentaRapidaRetailEC
                             ' Any row in TBPromocionesCruzadasClientes blocks the promotion.
                             If importe_fila - txtDsctoPrecio.EditValue >= fila("importe_minimo") And TBPromocionesCruzadasClientes.Rows.Count = 0 Then
                                 importe_promocion = importe_fila
-                                importe_minimo = fila("importe_minimo")
-                                nombrePromo = fila("nom_promocion")
+                                nombre_promocion = fila("nom_promocion")
                                 indicePromocion = TBPromocionesCruzadas.Rows.IndexOf(fila)
 
                                 flag_encontro_promocion_cruzada = True
 
                                 nroPromocionesCruzadas = 1
-                                nombre_promocion = fila("nom_promocion")
                                 Exit For
                             End If
 
                         Next
-                        ' The check after the loop uses the won row's amount, minus the price
-                        ' discount, with that row's minimum and name.
+                        ' The won row's amount is kept minus the price discount.
                         importe_promocion = importe_promocion - txtDsctoPrecio.EditValue
 
-                        If flag_encontro_promocion_cruzada Then
-                            flag_encontro_promocion_cruzada = True
-                            nroPromocionesCruzadas = 1
-                            nombre_promocion = nombrePromo
-                        Else
-                            flag_encontro_promocion_cruzada = False
-                            nroPromocionesCruzadas = 0
-                            nombre_promocion = nombrePromo
-                        End If
+                        If Not flag_encontro_promocion_cruzada Then nroPromocionesCruzadas = 0
 
                         If nroPromocionesCruzadas = 1 Then
                             Dim msg As New MensajeSimple
