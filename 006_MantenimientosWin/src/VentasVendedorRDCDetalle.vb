@@ -63,20 +63,6 @@ Public Class VentasVendedorRDCDetalle
     Sub Buscar_Inicio()
         Try
 
-            Me.Invoke(New Action(Sub()
-                                     btnBuscar.Enabled = False
-                                     btnExportar.Enabled = False
-                                     deFechaInicio.Enabled = False
-                                     deFechaFin.Enabled = False
-
-                                     fechaIni = deFechaInicio.EditValue
-                                     fechaFin = deFechaFin.EditValue
-                                     tiendaSel = rgTienda.EditValue
-                                     horaVisibleSel = teHoraIni.Visible
-                                     horaIniSel = teHoraIni.Value
-                                     horaFinSel = teHoraFin.Value
-                                 End Sub))
-
             ' The four tables are only reloaded when idmodulo is 30. For any other module they
             ' keep their previous contents.
             If (idmodulo = 30) Then
@@ -148,6 +134,17 @@ Public Class VentasVendedorRDCDetalle
         End If
         ' Shown here and hidden again in Buscar_Fin, once the query has finished.
         PB_Buscar.Visibility = BarItemVisibility.Always
+        btnBuscar.Enabled = False
+        btnExportar.Enabled = False
+        deFechaInicio.Enabled = False
+        deFechaFin.Enabled = False
+
+        fechaIni = deFechaInicio.EditValue
+        fechaFin = deFechaFin.EditValue
+        tiendaSel = rgTienda.EditValue
+        horaVisibleSel = teHoraIni.Visible
+        horaIniSel = teHoraIni.Value
+        horaFinSel = teHoraFin.Value
         BackgroundWorker1.RunWorkerAsync()
     End Sub
 
