@@ -94,22 +94,19 @@ Public Class bandejaAprobacionPPTO
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        Me.btnProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        Me.btnAprobar.Enabled = True
+        Me.btnDesaprobar.Enabled = True
         ' On failure the grid keeps its previous data source.
         If msje_error <> "" Then
 
             AlertControl1.Show(Me, "Proceso denegando", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msje_error, My.Resources.problema)
-            Me.btnProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-            Me.btnAprobar.Enabled = True
-            Me.btnDesaprobar.Enabled = True
             Exit Sub
         End If
 
         GridControl2.DataSource = TB
         ' Column widths are refitted after each load because the data changes between refreshes.
         BandedGridView1.BestFitColumns()
-        Me.btnProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-        Me.btnAprobar.Enabled = True
-        Me.btnDesaprobar.Enabled = True
     End Sub
 
     Private Sub btnAprobar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAprobar.ItemClick

@@ -80,22 +80,17 @@ Public Class bandejaAprobacionSC
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        btnProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        btnAprobar.Enabled = True
+        btnDesaprobar.Enabled = True
         If msje_error <> "" Then
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msje_error, My.Resources.problema)
             msje_error = ""
-            btnProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-            btnAprobar.Enabled = True
-            btnDesaprobar.Enabled = True
             Return
         End If
 
         gcCabecera.DataSource = TB
         gvCabecera.BestFitColumns()
-
-        btnProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-
-        btnAprobar.Enabled = True
-        btnDesaprobar.Enabled = True
     End Sub
 
     Private Sub btnAprobar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAprobar.ItemClick
