@@ -21,8 +21,7 @@ Public Class VersionesTienda
             MessageBox.Show(e.Error.Message)
             Return
         End If
-        gvDetalle.GridControl.DataSource = Help_Desk_BL.VerVersionTiendas()
-        gvDetalle.BestFitColumns()
+        btnBuscar_Click(sender, EventArgs.Empty)
     End Sub
 
 
