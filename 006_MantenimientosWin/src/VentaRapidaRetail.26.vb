@@ -171,13 +171,11 @@ Partial Public Class VentaRapidaRetail
         ' Vouchers are ignored in points mode and when the item is unchecked.
         If rgPagaCon.EditValue = "P" OrElse Not btnVale.Checked Then
         Else
-            If btnVale.Checked Then
-                btnProducto.Checked = False
-                btnVendedor.Checked = False
-                btnCliente.Checked = False
-                btnCupon.Checked = False
-                btnEliminarCupon.Checked = False
-            End If
+            btnProducto.Checked = False
+            btnVendedor.Checked = False
+            btnCliente.Checked = False
+            btnCupon.Checked = False
+            btnEliminarCupon.Checked = False
             ' The generic POS client cannot receive vouchers, so a real client is required.
             If Aux_Codigo = ConfigurationManager.AppSettings("codigo_auxiliar_pos") Then
                 AlertControl1.Show(Me, "Denegado", "Debe ingresar al cliente", "", My.Resources.problema)

@@ -180,13 +180,11 @@ Partial Public Class VentaRapidaRetailEC
         End If
 
         ' Unchecks the other toolbar check items so only one of them is active at a time.
-        If btnVale.Checked Then
-            btnProducto.Checked = False
-            btnVendedor.Checked = False
-            btnCliente.Checked = False
-            btnCupon.Checked = False
-            btnEliminarCupon.Checked = False
-        End If
+        btnProducto.Checked = False
+        btnVendedor.Checked = False
+        btnCliente.Checked = False
+        btnCupon.Checked = False
+        btnEliminarCupon.Checked = False
 
         ' Matching the generic POS auxiliary code means no customer has been entered yet.
         If Aux_Codigo = ConfigurationManager.AppSettings("codigo_auxiliar_pos") Then
