@@ -16,7 +16,6 @@ Public Class SeparacionStock_Edit
     Dim strNumeroBusqueda As String = ""
     Dim BE As New TelviZo.BusinessEntities.SeparacionStock_BE
     Public Property Padre() As SeparacionStock = New SeparacionStock
-    Dim SumCantidad As Integer = 0
     Private _idseparacionstock As Integer
 
     Public Property IdSeparacionStock() As Integer
@@ -147,12 +146,10 @@ Public Class SeparacionStock_Edit
                             NewRow("cantidad") = Stock
                             NewRow("cantidadtmp") = CInt(row!cantidadtmp)
                             NewRow("observacion") = "Stock menor que cantidad solicitada " & CInt(row!cantidad)
-                            SumCantidad += Stock
                         Else
                             NewRow("cantidad") = CInt(row!cantidad)
                             NewRow("cantidadtmp") = CInt(row!cantidadtmp)
                             NewRow("observacion") = ""
-                            SumCantidad += CInt(row!cantidad)
                         End If
                     End If
                 ElseIf row!idauditoria > 0 Then
@@ -165,8 +162,6 @@ Public Class SeparacionStock_Edit
                     NewRow("cantidad") = CInt(row!cantidad)
                     NewRow("cantidadtmp") = CInt(row!cantidad)
                     NewRow("observacion") = ""
-
-                    SumCantidad += CInt(row!cantidad)
                 End If
                 dtDetalletmp.Rows.Add(NewRow)
             Next
@@ -239,7 +234,7 @@ Public Class SeparacionStock_Edit
                 BE.NUMERO_ORDEN = strNumeroOrden
                 BE.IDAUDITORIA = strIdAuditoria
                 If IdSeparacionStock = 0 Then
-                    SumCantidad = 0
+                    Dim SumCantidad As Integer = 0
                     For Each row As DataRow In dtDetalle.Rows
                         SumCantidad += CInt(row!cantidad)
                     Next
@@ -362,19 +357,16 @@ Public Class SeparacionStock_Edit
                         NewRow("cantidad") = Stock
                         NewRow("cantidadtmp") = CInt(row!cantidad)
                         NewRow("observacion") = "Stock menor que cantidad solicitada " & CInt(row!cantidad)
-                        SumCantidad += Stock
                     Else
                         NewRow("cantidad") = CInt(row!cantidad)
                         NewRow("cantidadtmp") = CInt(row!cantidad)
                         NewRow("observacion") = ""
-                        SumCantidad += CInt(row!cantidad)
                     End If
                 End If
                 dtDetalletmp.Rows.Add(NewRow)
             Next
         Else
         End If
-        gcDetalle.DataSource = dtDetalletmp
         dtDetalle.Clear()
         dtDetalle = dtDetalletmp.Copy
         gcDetalle.DataSource = dtDetalle
