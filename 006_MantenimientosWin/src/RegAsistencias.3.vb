@@ -51,9 +51,6 @@ Partial Public Class RegAsistencias
             For Each Fila As DataRow In TB1.Rows
                 If Fila.Item("persona") = Fila2 Then
                     TotalHorasTrabajadas += Fila.Item("horas_trabajadas1")
-                    ' kardex_horas is written before the minute carry on the same row and written
-                    ' again when the carry adds an hour.
-                    Fila.Item("kardex_horas") = TotalHorasTrabajadas
 
                     TotalMinutosTrabajados += Fila.Item("minutos_trabajados")
                     ' Minutes carry into hours at most once per row. Example: 07:50 so far plus a
@@ -61,8 +58,9 @@ Partial Public Class RegAsistencias
                     If TotalMinutosTrabajados > 59 Then
                         TotalHorasTrabajadas = TotalHorasTrabajadas + 1
                         TotalMinutosTrabajados = TotalMinutosTrabajados - 60
-                        Fila.Item("kardex_horas") = TotalHorasTrabajadas
                     End If
+                    ' kardex_horas is written after the minute carry, so it has the hours of kardex_horas1.
+                    Fila.Item("kardex_horas") = TotalHorasTrabajadas
                     ' The "00" format pads to two digits, so 8 h 5 min shows as "08:05". Hours
                     ' above 99 keep all their digits.
                     ValorCadenaHora = Format(TotalHorasTrabajadas, "00") & ":" & Format(TotalMinutosTrabajados, "00")
