@@ -115,16 +115,16 @@ Public Class RercordVendedores
                         End If
                     End If
                 Next
+                TB.AcceptChanges()
+                For Each row As DataRow In TB.Rows
+                    ' Share of the salesperson's total converted units. For example, 24 units out of a
+                    ' kp_general of 96 gives 25. If kp_general is 0, the Decimal division throws, and
+                    ' the catch below turns that into msj_error.
+                    If Not IsDBNull(row("unidades_total")) Then
+                        row("porc_venta") = (row("unidades_total") * 100) / kp_general
+                    End If
+                Next
             End If
-            TB.AcceptChanges()
-            For Each row As DataRow In TB.Rows
-                ' Share of the salesperson's total converted units. For example, 24 units out of a
-                ' kp_general of 96 gives 25. If kp_general is 0, the Decimal division throws, and
-                ' the catch below turns that into msj_error.
-                If General.CredencialSistema = General.eCredencial.Demo AndAlso Not IsDBNull(row("unidades_total")) Then
-                    row("porc_venta") = (row("unidades_total") * 100) / kp_general
-                End If
-            Next
             TB.AcceptChanges()
 
         Catch ex As Exception
