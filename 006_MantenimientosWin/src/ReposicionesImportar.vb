@@ -46,7 +46,6 @@ Public Class ReposicionesImportar
     Dim tipoTRF As String = ""
     Dim ID_AlmacenOrigenTRF As String = ""
     Dim ID_AlmacenDestinoTRF As String = ""
-    Dim TBGuias As DataTable
 
     Private Property rgFiltro As Object
 
@@ -539,17 +538,16 @@ Public Class ReposicionesImportar
                     ' Only types 12, 13 and 14 issue dispatch guides, and each receives the id
                     ' held in cont after the loop, which is the last header created for this
                     ' category.
-                    TBGuias = Tabla1
                     Select Case cboTipoTransferencia.EditValue
                         Case 12
                             tipoTRF = "DEVOLUCIÓN CD - TIENDAS"
-                            generarGuias(cont)
+                            generarGuias(cont, Tabla1)
                         Case 13
                             tipoTRF = "DEVOLUCIÓN CD MERMA - TIENDAS"
-                            generarGuias(cont)
+                            generarGuias(cont, Tabla1)
                         Case 14
                             tipoTRF = "REASIGNACIÓN - TIENDAS"
-                            generarGuias(cont)
+                            generarGuias(cont, Tabla1)
                     End Select
 
                 End If
@@ -558,7 +556,7 @@ Public Class ReposicionesImportar
     End Sub
 
 
-    Public Sub generarGuias(idrepo As Integer)
+    Public Sub generarGuias(idrepo As Integer, TBGuias As DataTable)
         Try
             Dim per As Persona_BE
             Dim docSer As Documento_Serie_BE
@@ -764,7 +762,6 @@ Public Class ReposicionesImportar
         Dim dk As New Documento_BE
         BEMovInverso = New Kardex_BE
 
-        BEMovInverso.IdAlmacen = ID_AlmacenDestinoTRF
         BEMovInverso.IdAlmacen = ID_AlmacenDestinoTRF
         BEMovInverso.Idalmacen_destino = ID_AlmacenDestinoTRF
         BEMovInverso.Codigo_Estado = "09"
