@@ -26,7 +26,6 @@ Public Class RegAsistencia
     End Sub
 
     Private Sub RegAsistencia_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        BackgroundWorker1.WorkerSupportsCancellation = True
         Inicio()
     End Sub
 
