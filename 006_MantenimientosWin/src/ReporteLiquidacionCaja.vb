@@ -19,20 +19,14 @@ Public Class ReporteLiquidacionCaja
     End Sub
 
     Sub hilo_inicio()
-        Try
-            filtro = Nothing
-            ' Val returns 0 for an empty, Nothing or non-numeric code, so the salesperson filter
-            ' is left out and all salespeople are fetched.
-            If Val(cboVendedor.Codigo) > 0 Then
-                ' Single quotes are doubled so the code stays inside the SQL string literal.
-                filtro = "a.idvendedor='" + Replace(cboVendedor.Codigo, "'", "''") + "'"
-            End If
-            TBx = OrdenDistribucion_BL.traerODLiquidacionCaja(deDesde.EditValue, deHasta.EditValue, filtro)
-
-
-        Catch ex As Exception
-            Throw
-        End Try
+        filtro = Nothing
+        ' Val returns 0 for an empty, Nothing or non-numeric code, so the salesperson filter
+        ' is left out and all salespeople are fetched.
+        If Val(cboVendedor.Codigo) > 0 Then
+            ' Single quotes are doubled so the code stays inside the SQL string literal.
+            filtro = "a.idvendedor='" + Replace(cboVendedor.Codigo, "'", "''") + "'"
+        End If
+        TBx = OrdenDistribucion_BL.traerODLiquidacionCaja(deDesde.EditValue, deHasta.EditValue, filtro)
     End Sub
 
     Sub hilo_fin()
