@@ -289,11 +289,8 @@ Partial Public Class Tran_Documento_Venta_Edit
                             If Not IsNothing(padre) Then padre.actualizar()
                             Me.Close()
                         Else
-                            If IdDoc > 0 Then
-                                Dim kardateoDev As Kardex_BE = Kardex_BL.Obtener_Cabecera(IdDoc)
-                                Kardex_BL.Anula(IdDoc, kardateoDev.IdAuditoria, kardateoDev.Codigo_Documento, 0, 0)
-                                IdDoc = 0
-                            End If
+                            AnularDevolucionConsignacion(IdDoc)
+                            IdDoc = 0
                             AlertControl1.Show(Me, "Error", "No se grabo el Doc. Venta", "error", My.Resources.problema)
                         End If
 
@@ -317,14 +314,17 @@ Partial Public Class Tran_Documento_Venta_Edit
         Catch ex As Exception
             ' Compensating step: it annuls the consignment return only when it was created and an
             ' exception followed. An update never sets IdDoc.
-            If IdDoc > 0 Then
-                Dim kardateo As New Kardex_BE
-                kardateo = Kardex_BL.Obtener_Cabecera(IdDoc)
-                Kardex_BL.Anula(IdDoc, kardateo.IdAuditoria, kardateo.Codigo_Documento, 0, 0)
-            End If
+            AnularDevolucionConsignacion(IdDoc)
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
 
         End Try
+    End Sub
+
+    Private Sub AnularDevolucionConsignacion(IdDoc As Integer)
+        If IdDoc > 0 Then
+            Dim kardateo As Kardex_BE = Kardex_BL.Obtener_Cabecera(IdDoc)
+            Kardex_BL.Anula(IdDoc, kardateo.IdAuditoria, kardateo.Codigo_Documento, 0, 0)
+        End If
     End Sub
 
 
