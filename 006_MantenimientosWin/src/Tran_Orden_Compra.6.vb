@@ -210,6 +210,7 @@ Partial Public Class Tran_Orden_Compra
                     ' the source, and "03" is the same state code passed to recuperar.
                     BE.IdAuditoria = 0
                     BE.IdOrden = 0
+                    Dim NroOrdenOrigen As Integer = BE.Numero_Orden
                     BE.Numero_Orden = 0
 
                     BE.IdOrden_Origen = BandedGridView1.GetFocusedRowCellValue("idorden")
@@ -239,7 +240,7 @@ Partial Public Class Tran_Orden_Compra
                             ' The import header is loaded again before saving. For local orders
                             ' this is its first load.
                             beImp = BLImportaciones.traerImportacionPoriD(idimportacion)
-                            AgregarOCenImportacion(ocBE)
+                            AgregarOCenImportacion(ocBE, NroOrdenOrigen)
                             BLImportaciones.actualizar(beImp, TBCompras, TBDet, TBGastos)
                             ' Reset only after the import update, so a later clone does not attach
                             ' to this import again.
@@ -259,7 +260,7 @@ Partial Public Class Tran_Orden_Compra
         End Try
     End Sub
 
-    Private Sub AgregarOCenImportacion(ByVal BEx As TelviZo.BusinessEntities.Compra_Orden_BE)
+    Private Sub AgregarOCenImportacion(ByVal BEx As TelviZo.BusinessEntities.Compra_Orden_BE, ByVal NroOrdenOrigen As Integer)
         Dim drcompras As DataRow
         'Integramos esta OC a la Importación
         Dim drDok As DataRow, dtDetCostos As New DataTable, dt As New DataTable, drDetDocumento As DataRow, drDetOC As DataRow, dtDetOC As New DataTable
@@ -290,7 +291,7 @@ Partial Public Class Tran_Orden_Compra
 
         drcompras.Item("unidad_solicitada") = drDok.Item("unidad_solicitada")
         drcompras.Item("unidad_recepcionada") = drDok.Item("unidad_recepcionada")
-        drcompras.Item("NroOrdenOrigen") = TelviZo.BusinessLogic.Compra_Orden_BL.Obtener_Cabecera(BandedGridView1.GetFocusedRowCellValue("idorden")).Numero_Orden
+        drcompras.Item("NroOrdenOrigen") = NroOrdenOrigen
         drcompras.Item("tipo_cambio") = 0.0
 
         TBCompras.Rows.Add(drcompras)
