@@ -56,9 +56,7 @@ Partial Public Class Tran_Documento_Venta_Edit
             Call camposDocAlmacen(True)
             Call documentoAlmacen()
 
-            RemoveHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
-            chkConsignacion.EditValue = "N"
-            AddHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
+            DesmarcarConsignacionSinEvento()
         Else
             busAlmacen.Enabled = False
             ' Contra-stock off clears the warehouse to 0, but the contra-guide block below clears
@@ -148,9 +146,7 @@ Partial Public Class Tran_Documento_Venta_Edit
                 Call camposDocAlmacen(True)
                 Call documentoAlmacen()
 
-                RemoveHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
-                chkConsignacion.EditValue = "N"
-                AddHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
+                DesmarcarConsignacionSinEvento()
 
 
             Else
@@ -185,9 +181,7 @@ Partial Public Class Tran_Documento_Venta_Edit
                 Call camposDocAlmacen(True)
                 Call documentoAlmacen()
 
-                RemoveHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
-                chkConsignacion.EditValue = "N"
-                AddHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
+                DesmarcarConsignacionSinEvento()
 
 
             Else
@@ -574,6 +568,12 @@ Partial Public Class Tran_Documento_Venta_Edit
 
         End If
 
+    End Sub
+
+    Private Sub DesmarcarConsignacionSinEvento()
+        RemoveHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
+        chkConsignacion.EditValue = "N"
+        AddHandler chkConsignacion.CheckedChanged, AddressOf chkConsignacion_CheckedChanged
     End Sub
 
 End Class
