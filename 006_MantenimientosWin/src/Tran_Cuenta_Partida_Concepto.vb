@@ -280,9 +280,10 @@ Public Class Tran_Cuenta_Partida_Concepto
                     busCentroCostos.Codigo = ""
                     busCentroCostos.popTexto.EditValue = ""
                 End If
-                If Plan_Contable_BL.Obtener_Variable(Partida_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "anexo_obligatorio") = "S" Then
+                Dim cuentaPartida As String = Partida_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio)
+                If Plan_Contable_BL.Obtener_Variable(cuentaPartida, _Anio, "anexo_obligatorio") = "S" Then
                     busAnexo.Enabled = True
-                    busAnexo.Filtro = "idtipoanexo='" & Replace(Plan_Contable_BL.Obtener_Variable(Partida_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "idtipoanexo"), "'", "''") & "'"
+                    busAnexo.Filtro = "idtipoanexo='" & Replace(Plan_Contable_BL.Obtener_Variable(cuentaPartida, _Anio, "idtipoanexo"), "'", "''") & "'"
                     busAnexo.Codigo = ""
                     busAnexo.popTexto.EditValue = ""
                 Else
@@ -298,9 +299,10 @@ Public Class Tran_Cuenta_Partida_Concepto
                     busCentroCostos.Codigo = ""
                     busCentroCostos.popTexto.EditValue = ""
                 End If
-                If Plan_Contable_BL.Obtener_Variable(Concepto_Contable_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "anexo_obligatorio") = "S" Then
+                Dim cuentaConcepto As String = Concepto_Contable_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio)
+                If Plan_Contable_BL.Obtener_Variable(cuentaConcepto, _Anio, "anexo_obligatorio") = "S" Then
                     busAnexo.Enabled = True
-                    busAnexo.Filtro = "idtipoanexo='" & Replace(Plan_Contable_BL.Obtener_Variable(Concepto_Contable_BL.Obtener_Cuenta(busGeneral.Codigo, _Anio), _Anio, "idtipoanexo"), "'", "''") & "'"
+                    busAnexo.Filtro = "idtipoanexo='" & Replace(Plan_Contable_BL.Obtener_Variable(cuentaConcepto, _Anio, "idtipoanexo"), "'", "''") & "'"
                     busAnexo.Codigo = ""
                     busAnexo.popTexto.EditValue = ""
                 Else
