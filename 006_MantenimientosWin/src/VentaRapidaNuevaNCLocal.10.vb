@@ -464,16 +464,11 @@ Partial Public Class VentaRapidaNuevaNCLocal
                     ruta_imagen = System.Configuration.ConfigurationSettings.AppSettings("PDF").ToString().Trim
 
                     imageFile = ruta_imagen + "\\" + codigoSerieDocumento + ".bmp"
-                    Dim _bitmap As Image = Nothing
 
                     ' The bitmap is loaded only for non-matricial electronic printing and only if
                     ' a file named after the document code exists.
                     If System.IO.File.Exists(imageFile) Then
-                        _bitmap = Image.FromFile(imageFile)
-                    Else
-                    End If
-                    If _bitmap IsNot Nothing Then
-                        _bitmap.Dispose()
+                        Image.FromFile(imageFile).Dispose()
                     End If
                 End If
 
