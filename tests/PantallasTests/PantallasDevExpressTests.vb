@@ -349,29 +349,6 @@ Public Class PantallasDevExpressTests
         Assert.Equal("S", Ejecutar("SELECT flag_recepcionado FROM compras_solicitud_cabecera WHERE idsolicitud = @i", "@i", id))
     End Sub
 
-    ''' <summary>Recepción de Solicitudes: the footer under the detail's requested quantity sums the lines of the request clicked.</summary>
-    <Fact>
-    Public Sub ElPieDelDetalleDeRecepcionSumaLasCantidadesSolicitadas()
-        Dim id = CInt(Ejecutar("INSERT INTO compras_solicitud_cabecera (numero_solicitud, fecha_solicitud, codigo_estado, flag_aprobado) VALUES (9, @f, '25', 'S') RETURNING idsolicitud", "@f", Today))
-        Ejecutar("INSERT INTO compras_solicitud_detalle (idsolicitud, codigo_producto, cantidad_solicitada) VALUES (@i, 'SRP-1', 2), (@i, 'SRP-2', 3)", "@i", id)
-        Try
-            Using pantalla As New SolicitudesRecepcion
-                pantalla.Show()
-                Dim espera = Now.AddSeconds(30)
-                Do While Ctl(pantalla, "gcCabecera").DataSource Is Nothing AndAlso Now < espera
-                    Application.DoEvents()
-                Loop
-                Dim tb = DirectCast(Ctl(pantalla, "gcCabecera").DataSource, DataTable)
-                Ctl(pantalla, "gvCabecera").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idsolicitud = " & id)(0))
-                GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Ctl(pantalla, "gcCabecera"), {EventArgs.Empty})
-                Assert.Equal(String.Format("{0: #,#.0000}", 5D), DirectCast(Ctl(pantalla, "GridColumn43"), DevExpress.XtraGrid.Columns.GridColumn).SummaryText)
-            End Using
-        Finally
-            Ejecutar("DELETE FROM compras_solicitud_detalle WHERE idsolicitud = @i", "@i", id)
-            Ejecutar("DELETE FROM compras_solicitud_cabecera WHERE idsolicitud = @i", "@i", id)
-        End Try
-    End Sub
-
     ''' <summary>In the product picker a quantity typed in one row stays when another row is then ticked (that row takes 1), and Aceptar brings back both.</summary>
     <Fact>
     Public Sub ElSelectorDeProductosGuardaLaCantidadTecleadaAlMarcarOtraFila()

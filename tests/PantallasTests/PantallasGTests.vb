@@ -289,6 +289,8 @@ Public Class PantallasGTests
         End Try
     End Sub
 
+    ''' <summary>Recepcion de Solicitudes: the detail lists the lines of the request clicked and the footer under its requested quantity sums
+    ''' them; Cancela Item cancels the focused line.</summary>
     <Fact>
     Public Sub SolicitudesRecepcionMuestraLasLineasDeLaSolicitudYCancelaUnItem()
         Dim id = CInt(Ejecutar("INSERT INTO compras_solicitud_cabecera (numero_solicitud, fecha_solicitud, codigo_estado, flag_aprobado) VALUES (9, @f, '25', 'S') RETURNING idsolicitud", "@f", Today))
@@ -304,6 +306,7 @@ Public Class PantallasGTests
                 Ctl(pantalla, "gvCabecera").FocusedRowHandle = tb.Rows.IndexOf(tb.Select("idsolicitud = " & id)(0))
                 GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Ctl(pantalla, "gcCabecera"), {EventArgs.Empty})
                 Assert.Equal(2, DirectCast(Ctl(pantalla, "gcDetalle").DataSource, DataTable).Rows.Count)
+                Assert.Equal(String.Format("{0: #,#.0000}", 5D), DirectCast(Ctl(pantalla, "GridColumn43"), DevExpress.XtraGrid.Columns.GridColumn).SummaryText)
                 Ctl(pantalla, "btnCancelaItem").PerformClick()
             End Using
             Assert.Equal("40", Ejecutar("SELECT codigo_estado FROM compras_solicitud_detalle WHERE idsolicitud = @i AND codigo_producto = 'SRG-1'", "@i", id))
