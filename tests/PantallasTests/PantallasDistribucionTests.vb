@@ -97,26 +97,21 @@ Public Class PantallasDistribucionTests
     ''' deleted in turn leaves the second one listed.</summary>
     <Fact>
     Public Sub Salida_de_mercaderia_elimina_solo_el_producto_elegido()
-        Dim responder As EventHandler = Sub(s, e)
-                                            For Each f In Application.OpenForms.OfType(Of Mensaje_Confirmacion).ToList()
-                                                f.Aceptar(True)
-                                            Next
-                                        End Sub
-        Using t As New Timer With {.Interval = 200}, pantalla As New SalidaProductos
-            AddHandler t.Tick, responder
-            t.Start()
-            pantalla.Show()
-            Dim tabla = DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable)
-            Dim vista = Ctl(pantalla, "GridView2")
-            Ctl(pantalla, "busGeneral").Codigo = "1000100001"
-            Ctl(pantalla, "busGeneral").Codigo = "1000100002"
-            vista.FocusedRowHandle = 0
-            pantalla.Eliminar()
-            Ctl(pantalla, "busGeneral").Codigo = "2000100001"
-            vista.FocusedRowHandle = 1
-            pantalla.Eliminar()
-            Assert.Equal({"1000100002"}, tabla.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codigo_producto"))))
-        End Using
+        Confirmando(Sub()
+                        Using pantalla As New SalidaProductos
+                            pantalla.Show()
+                            Dim tabla = DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable)
+                            Dim vista = Ctl(pantalla, "GridView2")
+                            Ctl(pantalla, "busGeneral").Codigo = "1000100001"
+                            Ctl(pantalla, "busGeneral").Codigo = "1000100002"
+                            vista.FocusedRowHandle = 0
+                            pantalla.Eliminar()
+                            Ctl(pantalla, "busGeneral").Codigo = "2000100001"
+                            vista.FocusedRowHandle = 1
+                            pantalla.Eliminar()
+                            Assert.Equal({"1000100002"}, tabla.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codigo_producto"))))
+                        End Using
+                    End Sub)
     End Sub
 
     <Fact>
