@@ -8,11 +8,11 @@
 # dialogs open on the user's desktop folder and stop on a message when it is missing: it is made too.
 set -eu
 cd "$(dirname "$0")"
-grep -o '/var/lib/telvizo/[^"]*' 006_MantenimientosWin/src/App.config | sort -u | xargs mkdir -p
-mkdir -p "$(sed -n 's/^RUTA=//p' 006_MantenimientosWin/src/Torberio-Data/Update.ini)/ZIP"
+grep -o '/var/lib/telvizo/[^"]*' src/Mantenimientos.Win/App.config | sort -u | xargs mkdir -p
+mkdir -p "$(sed -n 's/^RUTA=//p' src/Mantenimientos.Win/Torberio-Data/Update.ini)/ZIP"
 bash stubs/Certificado/crear.sh >/dev/null
 [ -z "${HOME:-}" ] || mkdir -p "$HOME/Desktop"
 for d in "$@"; do
   mkdir -p "$d/C:/Torberio-Data" "$d/C:/Torberio-ERP/TRF"
-  for f in 006_MantenimientosWin/src/Torberio-Data/*.ini; do cp "$f" "$d/C:/Torberio-Data/"; cp "$f" "$d/C:\\Torberio-Data\\${f##*/}"; done
+  for f in src/Mantenimientos.Win/Torberio-Data/*.ini; do cp "$f" "$d/C:/Torberio-Data/"; cp "$f" "$d/C:\\Torberio-Data\\${f##*/}"; done
 done

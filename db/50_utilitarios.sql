@@ -1,4 +1,4 @@
--- What 005_Utilitarios (GenerarPDF) reads besides the invoice tables HDocumento/DDocumento:
+-- What Utilitarios (GenerarPDF) reads besides the invoice tables HDocumento/DDocumento:
 -- torberio_faro.dbo.EMPRESAS (the SUNAT resolution number printed for the issuer's RUC) and
 -- dbo.CantidadConLetra (an amount in Spanish words, followed in the query by the currency name).
 CREATE SCHEMA IF NOT EXISTS torberio_faro;

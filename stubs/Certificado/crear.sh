@@ -5,7 +5,7 @@
 # settings of the program's configuration file (argument 1, default 006's App.config) with which SPM's FirmarXML
 # signs the XML of the sales. An existing file is kept.
 set -eu
-config="${1:-$(dirname "$0")/../../006_MantenimientosWin/src/App.config}"
+config="${1:-$(dirname "$0")/../../src/Mantenimientos.Win/App.config}"
 valor() { grep -o "key=\"$1\" value=\"[^\"]*\"" "$config" | head -1 | sed 's/.*value="\([^"]*\)"/\1/'; }
 carpeta=$(valor Certificados); clave=$(valor ClaveCertificado); ruc=$(valor ruc_empresa)
 archivo="${carpeta%/}/$ruc.pfx"

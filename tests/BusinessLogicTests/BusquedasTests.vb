@@ -11,7 +11,7 @@ Public Class BusquedasTests
         Entorno.Iniciar()
     End Sub
 
-    Private Shared ReadOnly Fuentes As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "006_MantenimientosWin", "src")
+    Private Shared ReadOnly Fuentes As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "Mantenimientos.Win")
 
     ''' <summary>The text of a Filtro assignment: each variable part (a variable, a call) is 1, quoted where the text
     ''' around it does not quote it; of an IIf, the last branch.</summary>

@@ -14,7 +14,7 @@ Public Class PantallasPuntoVentaTests
     <Fact>
     Public Sub Ticket_electronico_trae_el_qr_y_el_resumen_del_xml_firmado_de_la_venta()
         Dim raiz = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../.."))
-        Process.Start("bash", """" & raiz & "/stubs/Certificado/crear.sh"" """ & raiz & "/006_MantenimientosWin/src/App.config""").WaitForExit()
+        Process.Start("bash", """" & raiz & "/stubs/Certificado/crear.sh"" """ & raiz & "/src/Mantenimientos.Win/App.config""").WaitForExit()
         Dim id = TelviZo.BusinessLogic.DocumentoVenta_BL.NuevoComercial(Venta.Nueva(118, Today, "0001", Venta.Pago("001", "01", 118)), Nothing, Nothing)
         Dim cab = TelviZo.BusinessLogic.DocumentoVenta_BL.ObtenerCabecera(id, "")
         Dim numero = "B" & Format(cab.Numero_Serie, "000") & "-" & Format(Val(cab.Numero_Documento), "0000000")
