@@ -1,6 +1,6 @@
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
-' Methods the toolbar of this screen calls and that were missing from it.
+' Methods the toolbar of this screen calls.
 Partial Public Class CierreCaja
 
     Sub Exportar()
