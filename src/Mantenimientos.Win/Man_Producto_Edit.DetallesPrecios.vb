@@ -1,6 +1,6 @@
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
-' Methods Grabar and the price buttons of this screen call and that were missing from it.
+' Methods Grabar and the price buttons of this screen call.
 Partial Public Class Man_Producto_Edit
 
     ''' <summary>Rebuilds BE.Caracteristicas from the rows of the characteristics grid.</summary>
