@@ -2,7 +2,7 @@ Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessEntities.General
 Imports TelviZo.BusinessEntities.Definiciones
 Imports TelviZo.BusinessLogic
-' The steps of inicio that were missing: buttons by access, the lists of the size and month
+' The steps of inicio: buttons by access, the lists of the size and month
 ' editors, the phase button's caption and which bands each role may edit (shown coloured).
 Partial Public Class Planeamiento_BA
 
