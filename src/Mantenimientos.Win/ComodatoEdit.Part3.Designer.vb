@@ -1,4 +1,4 @@
-﻿' Written for the build: the lost parts of InitializeComponent that placed the header of the form (customer,
+﻿' The lost parts of InitializeComponent that placed the header of the form (customer,
 ' document, date, seller, distribution order, notes) between the document row and the grid, with their captions,
 ' and docked the bars' dock controls (the bottom one holds the Agregar/Eliminar/Guardar/Salir bar).
 ' The finders' kinds follow what the code reads from them: the customer's numero_identidad and direccion, the

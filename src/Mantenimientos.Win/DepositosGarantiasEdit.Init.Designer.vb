@@ -1,4 +1,4 @@
-﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+﻿' The form's first designer code is lost; this lays out plainly the controls its code uses.
 Partial Class DepositosGarantiasEdit
     Private components As System.ComponentModel.IContainer
     Friend WithEvents LabelControl1, LabelControl2, LabelControl3, LabelControl4, LabelControl5, LabelControl6, LabelControl7 As DevExpress.XtraEditors.LabelControl

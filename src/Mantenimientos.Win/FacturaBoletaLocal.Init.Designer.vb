@@ -1,4 +1,4 @@
-﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+﻿' The form's first designer code is lost; this lays out plainly the controls its code uses.
 Partial Class FacturaBoletaLocal
     Private components As System.ComponentModel.IContainer
 

@@ -1,4 +1,4 @@
-﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+﻿' The form's first designer code is lost; this lays out plainly the controls its code uses.
 Partial Class FacturarGuias
 
     <System.Diagnostics.DebuggerStepThrough()>
@@ -578,7 +578,7 @@ Partial Class FacturarGuias
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
-        ' Key and text columns of the lookups, as the sibling screens' designers give them.
+        ' Key and text columns of the lookups.
         Me.busCliente.CargarTodo = True
         Me.busCliente2.CargarTodo = True
         Me.busDocumento.CargarTodo = True

@@ -1,4 +1,4 @@
-﻿' Written for the build: every control of the form is already created and placed by the other parts of
+﻿' Every control of the form is already created and placed by the other parts of
 ' InitializeComponent; of the parts that were lost, the guides' grid is written plainly with the columns its code reads:
 ' the guides are ticked in "ok" (gvPrincipal_CellValueChanged loads the lines of the ticked ones) and selected together
 ' for Generar Documentos (the selected rows).

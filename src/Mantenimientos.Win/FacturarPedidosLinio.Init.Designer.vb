@@ -1,4 +1,4 @@
-﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+﻿' The form's first designer code is lost; this lays out plainly the controls its code uses.
 Partial Class FacturarPedidosLinio
     Friend WithEvents colDetCodigo As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colDetProducto As DevExpress.XtraGrid.Columns.GridColumn
@@ -663,7 +663,7 @@ Partial Class FacturarPedidosLinio
         Me.colDetEmpresa = New DevExpress.XtraGrid.Columns.GridColumn() With {.FieldName = "idempresa", .Caption = "Empresa", .Visible = True}
         Me.colDetEmpresa.ColumnEdit = Me.cbEmpresa
         Me.gvDetalle.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colDetCodigo, Me.colDetProducto, Me.colDetCantidad, Me.colDetAtendida, Me.colDetAtender, Me.colDetImporte, Me.colDetEmpresa})
-        ' Key and text columns of the lookups, as the sibling screens' designers give them.
+        ' Key and text columns of the lookups.
         Me.cbFormaPago.Properties.ValueMember = "codigo_forpag"
         Me.cbFormaPago.Properties.DisplayMember = "forma_pago"
         Me.cboEmpresas.Properties.ValueMember = "idempresa"

@@ -1,4 +1,4 @@
-﻿' Written for the build: the form's first designer code is lost; this lays out plainly the controls its code uses.
+﻿' The form's first designer code is lost; this lays out plainly the controls its code uses.
 Partial Class GuiasPedidos
 
     <System.Diagnostics.DebuggerStepThrough()>
@@ -531,7 +531,7 @@ Partial Class GuiasPedidos
         Me.Controls.Add(Me.barDockControlBottom)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
-        ' Key and text columns of the lookups, and the finders' kinds, as the sibling screens give them.
+        ' Key and text columns of the lookups, and the finders' kinds.
         Me.cboSeries.Properties.ValueMember = "numero_serie"
         Me.cboSeries.Properties.DisplayMember = "serie"
         Me.cbAlmacen.Properties.ValueMember = "idalmacen"

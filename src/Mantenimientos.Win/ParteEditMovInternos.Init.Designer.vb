@@ -1,4 +1,4 @@
-﻿' Written for the build: the form's first designer code is lost; this lays out the controls its code uses, each label beside its field.
+﻿' The form's first designer code is lost; this lays out the controls its code uses, each label beside its field.
 Partial Class ParteEditMovInternos
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -1,4 +1,4 @@
-﻿' Written for the build: the form's first designer code is lost; this lays out the controls its code uses: the bar on top, the customer or seller finder, the document's fields, the lines' grid with the customer's panel at its right, and the totals under it.
+﻿' The form's first designer code is lost; this lays out the controls its code uses: the bar on top, the customer or seller finder, the document's fields, the lines' grid with the customer's panel at its right, and the totals under it.
 Partial Class VentaRapidaRetailEditLocal
 
     <System.Diagnostics.DebuggerStepThrough()>
