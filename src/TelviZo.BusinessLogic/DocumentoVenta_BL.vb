@@ -313,7 +313,7 @@ Public Class DocumentoVenta_BL
         If Fecha(Desde) IsNot Nothing Then sql &= " AND m.fecha >= @desde"
         If Fecha(Hasta) IsNot Nothing Then sql &= " AND m.fecha < @hasta"
         Return Datos.Tabla(sql & " ORDER BY m.secuencia_movimiento", "@id", CInt(Val(If(Codigo_Movimiento_Caja, 0))), "@desde", Fecha(Desde),
-                           "@hasta", If(Fecha(Hasta) Is Nothing, Nothing, CType(Fecha(Hasta), Date?).Value.Date.AddDays(1)))
+                           "@hasta", If(Fecha(Hasta) Is Nothing, Nothing, Fecha(Hasta).Value.Date.AddDays(1)))
     End Function
 
     Public Shared Function Listar_Todos_MovimientosLocal(ByVal Tipo As Object, ByVal Codigo_Movimiento_Caja As Object, ByVal Desde As Object, ByVal Hasta As Object) As DataTable
