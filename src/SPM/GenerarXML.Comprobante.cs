@@ -1110,8 +1110,8 @@ namespace SPM
                         xLinea = new XElement(uxt + "VoidedDocumentsLine",
                                       new XElement(cac1 + "LineID", row["cOrdenItem"].ToString().Trim().Trim()),
                                       new XElement(cac1 + "DocumentTypeCode", row["cUnidadMedida"].ToString().Trim().Trim()),
-                                      new XElement(uxt + "DocumentSerialID", partesDocumento[0].ToString().Trim().Trim()),
-                                      new XElement(uxt + "DocumentNumberID", partesDocumento[1].ToString().Trim().Trim()),
+                                      new XElement(uxt + "DocumentSerialID", partesDocumento[0].Trim()),
+                                      new XElement(uxt + "DocumentNumberID", partesDocumento[1].Trim()),
                                       new XElement(uxt + "VoidReasonDescription", row["vcDescripcionItem"].ToString().Trim()));
                     }
 

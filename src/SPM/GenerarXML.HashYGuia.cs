@@ -168,7 +168,7 @@ namespace SPM
                 // attribute of the buyer ID element, not from its text. If that element has no
                 // attributes, Attributes[0] throws. If the attribute order changes, a different
                 // value ends up in the QR text.
-                datosQR = Ayuda + VtTipodedocumentoAdquiriente.Attributes[0].Value.ToString()
+                datosQR = Ayuda + VtTipodedocumentoAdquiriente.Attributes[0].Value
                         + "|" + VtNumeroDocumentoAdquiriente.InnerText
                         + "|";
             }
@@ -383,7 +383,7 @@ namespace SPM
                 string Ayuda = datosQR;
                 // As in fnHash, the buyer's document type is the first attribute of the buyer ID
                 // element. It throws if that element has none.
-                datosQR = Ayuda + VtTipodedocumentoAdquiriente.Attributes[0].Value.ToString()
+                datosQR = Ayuda + VtTipodedocumentoAdquiriente.Attributes[0].Value
                         + "|" + VtNumeroDocumentoAdquiriente.InnerText
                         + "|";
             }

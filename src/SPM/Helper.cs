@@ -290,7 +290,7 @@ namespace SPM
                         // file.
                         drFacturaG["cUbigeo"] = "150103";
                         // nTipCam is kept as trimmed text. GuardarDocBD turns "" and "0" into 0.
-                        drFacturaG["nTipCam"] = Cabecera[58].ToString().Trim();
+                        drFacturaG["nTipCam"] = Cabecera[58].Trim();
                         dsFactura.Tables[0].Rows.Add(drFacturaG);
 
                         //la primera linea tambien trae el primer item
@@ -340,7 +340,7 @@ namespace SPM
                         DataRow drFacturaD = dsFactura.Tables[1].NewRow();
                         // A line whose first field is blank is skipped, which tolerates empty
                         // trailing lines. Field 0 is otherwise ignored.
-                        if (Detalle[0].ToString().Trim() != "")
+                        if (Detalle[0].Trim() != "")
                         {
                             drFacturaD["IDDetalle"] = Detalle[28];
                             drFacturaD["cOrdenItem"] = Detalle[29];
@@ -418,7 +418,7 @@ namespace SPM
             StreamWriter sObj;
             string strpg;
             // Slashes are removed so the date cannot add folder levels to the path.
-            strpg = strPath + letra + Convert.ToString(DateTime.Today.Date.ToString("dd\\MM\\yyyy")).Replace("/", "") + ".txt";
+            strpg = strPath + letra + DateTime.Today.Date.ToString("dd\\MM\\yyyy").Replace("/", "") + ".txt";
             sObj = File.AppendText(strpg);
             sObj.WriteLine("                                                             ");
             sObj.WriteLine("                                                             ");
