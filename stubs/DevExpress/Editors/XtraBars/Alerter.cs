@@ -33,8 +33,7 @@ namespace DevExpress.XtraBars.Alerter
                     owner.BeginInvoke((Action)(() => Show(owner, caption, text, hotTrackedText, image)));
                     return;
                 }
-                var f = new AlertForm(this, caption, text, hotTrackedText, image);
-                f.Show();
+                new AlertForm(this, caption, text, hotTrackedText, image).Show();
             }
             catch (Exception ex) when (ex is InvalidOperationException || ex is TypeInitializationException || ex is ArgumentException)
             {

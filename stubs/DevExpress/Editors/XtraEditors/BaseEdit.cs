@@ -288,8 +288,7 @@ namespace DevExpress.XtraEditors
             Box.MaxLength = p.MaxLength > 0 ? p.MaxLength : 32767;
             Box.CharacterCasing = p.CharacterCasing;
             if (p.PasswordChar != '\0') Box.PasswordChar = p.PasswordChar;
-            var h = p.Appearance.TextOptions.ToHorizontalAlignment();
-            Box.TextAlign = h;
+            Box.TextAlign = p.Appearance.TextOptions.ToHorizontalAlignment();
         }
 
         public override bool ReadOnly { get => base.ReadOnly; set { base.ReadOnly = value; if (Box != null) Box.ReadOnly = value; } }
