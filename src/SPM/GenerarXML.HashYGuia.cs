@@ -163,12 +163,11 @@ namespace SPM
                         + "|" + VtMontoAPagar.InnerText
                         + "|" + VtFechaEmision.InnerText
                         + "|";
-                string Ayuda = datosQR;
                 // For invoices and receipts, the buyer's document type comes from the first
                 // attribute of the buyer ID element, not from its text. If that element has no
                 // attributes, Attributes[0] throws. If the attribute order changes, a different
                 // value ends up in the QR text.
-                datosQR = Ayuda + VtTipodedocumentoAdquiriente.Attributes[0].Value
+                datosQR += VtTipodedocumentoAdquiriente.Attributes[0].Value
                         + "|" + VtNumeroDocumentoAdquiriente.InnerText
                         + "|";
             }
@@ -185,8 +184,7 @@ namespace SPM
                         + "|" + VtMontoAPagar.InnerText
                         + "|" + VtFechaEmision.InnerText
                         + "|";
-                string Ayuda = datosQR;
-                datosQR = Ayuda + VtTipodedocumentoAdquiriente.InnerText
+                datosQR += VtTipodedocumentoAdquiriente.InnerText
                         + "|" + VtNumeroDocumentoAdquiriente.InnerText
                         + "|";
             }
@@ -202,8 +200,7 @@ namespace SPM
                         + "|" + VtMontoAPagar.InnerText
                         + "|" + VtFechaEmision.InnerText
                         + "|";
-                string Ayuda = datosQR;
-                datosQR = Ayuda + VtTipodedocumentoAdquiriente.InnerText
+                datosQR += VtTipodedocumentoAdquiriente.InnerText
                         + "|" + VtNumeroDocumentoAdquiriente.InnerText
                         + "|";
             }
@@ -380,10 +377,9 @@ namespace SPM
                         + "|" + VtMontoAPagar.InnerText
                         + "|" + VtFechaEmision.InnerText
                         + "|";
-                string Ayuda = datosQR;
                 // As in fnHash, the buyer's document type is the first attribute of the buyer ID
                 // element. It throws if that element has none.
-                datosQR = Ayuda + VtTipodedocumentoAdquiriente.Attributes[0].Value
+                datosQR += VtTipodedocumentoAdquiriente.Attributes[0].Value
                         + "|" + VtNumeroDocumentoAdquiriente.InnerText
                         + "|";
             }
@@ -397,8 +393,7 @@ namespace SPM
                         + "|" + VtMontoAPagar.InnerText
                         + "|" + VtFechaEmision.InnerText
                         + "|";
-                string Ayuda = datosQR;
-                datosQR = Ayuda + VtTipodedocumentoAdquiriente.InnerText
+                datosQR += VtTipodedocumentoAdquiriente.InnerText
                         + "|" + VtNumeroDocumentoAdquiriente.InnerText
                         + "|";
             }
@@ -412,8 +407,7 @@ namespace SPM
                         + "|" + VtMontoAPagar.InnerText
                         + "|" + VtFechaEmision.InnerText
                         + "|";
-                string Ayuda = datosQR;
-                datosQR = Ayuda + VtTipodedocumentoAdquiriente.InnerText
+                datosQR += VtTipodedocumentoAdquiriente.InnerText
                         + "|" + VtNumeroDocumentoAdquiriente.InnerText
                         + "|";
             }

@@ -379,10 +379,7 @@ namespace SPM
                 streamReader.Close();
                 // Both tables now hold every row read, including any rows already in dsFactura
                 // before this call.
-                DataTable Tabla = dsFactura.Tables[0];
-                DataTable Tabla2 = dsFactura.Tables[1];
-
-                dsRetorno = GuardarDocBD(Tabla, Tabla2);
+                dsRetorno = GuardarDocBD(dsFactura.Tables[0], dsFactura.Tables[1]);
             }
             catch (Exception Ex)
             {

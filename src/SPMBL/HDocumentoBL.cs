@@ -15,28 +15,24 @@ namespace SPMBL
         {
             // Read, save and delete construct the data layer on the configured database; only
             // ActualizarArchivos passes a caller-supplied value.
-            HDocumentoDL oHDocumentoDL = new HDocumentoDL(Microsoft.Practices.EnterpriseLibrary.Data.DatabaseFactory.CreateDatabase().ConnectionString);
-            return oHDocumentoDL.fnGetHDocumento(oEntity);
+            return new HDocumentoDL(Microsoft.Practices.EnterpriseLibrary.Data.DatabaseFactory.CreateDatabase().ConnectionString).fnGetHDocumento(oEntity);
         }
 
         public List<HDocumentoBE> fnInsUpdHDocumento(HDocumentoBE oEntity)
         {
-            HDocumentoDL oHDocumentoDL = new HDocumentoDL(Microsoft.Practices.EnterpriseLibrary.Data.DatabaseFactory.CreateDatabase().ConnectionString);
-            return oHDocumentoDL.fnInsUpdHDocumento(oEntity);
+            return new HDocumentoDL(Microsoft.Practices.EnterpriseLibrary.Data.DatabaseFactory.CreateDatabase().ConnectionString).fnInsUpdHDocumento(oEntity);
         }
 
         public List<HDocumentoBE> fnDelHDocumento(HDocumentoBE oEntity)
         {
-            HDocumentoDL oHDocumentoDL = new HDocumentoDL(Microsoft.Practices.EnterpriseLibrary.Data.DatabaseFactory.CreateDatabase().ConnectionString);
-            return oHDocumentoDL.fnDelHDocumento(oEntity);
+            return new HDocumentoDL(Microsoft.Practices.EnterpriseLibrary.Data.DatabaseFactory.CreateDatabase().ConnectionString).fnDelHDocumento(oEntity);
         }
 
         public Boolean ActualizarArchivos(HDocumentoBE oEntity)
         {
             // The connection string comes from the entity, so a null oEntity throws here before
             // any data-layer call.
-            HDocumentoDL oHDocumentoDL = new HDocumentoDL(oEntity.Cadena); ;
-            return oHDocumentoDL.ActualizarArchivos(oEntity);
+            return new HDocumentoDL(oEntity.Cadena).ActualizarArchivos(oEntity);
         }
     }
 }
