@@ -202,9 +202,7 @@ namespace RabbitMQ
         {
             bool Existe = false;
 
-            string strconnection = Conexion;
-
-            using (SqlConnection connection = new SqlConnection(strconnection))
+            using (SqlConnection connection = new SqlConnection(Conexion))
             {
                 using (SqlCommand command = new SqlCommand("SELECT count(*) as cantidad FROM QUEUE_MQ where IDHASH=@IDHASH", connection))
                 {
