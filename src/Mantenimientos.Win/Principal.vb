@@ -220,8 +220,7 @@ Public Class Principal
             AddHandler vista.DoubleClick, Sub() aceptar.PerformClick()
             botones.Controls.Add(aceptar)
             If nuevo Then
-                Dim boton As New SimpleButton With {.Text = "Nuevo", .DialogResult = DialogResult.OK}
-                botones.Controls.Add(boton)
+                botones.Controls.Add(New SimpleButton With {.Text = "Nuevo", .DialogResult = DialogResult.OK})
             End If
             lista.Controls.Add(grilla)
             lista.Controls.Add(botones)

@@ -53,13 +53,12 @@ Public Class Documento_Recepcion_BL
     End Function
 
     Public Shared Function Nuevo(ByVal BE As Documento_Recepcion_BE) As Boolean
-        Dim o As Object = BE
         BE.Tipo_Persona = 2 ' a supplier's document (the screens set none; payables are picked by tipo_persona 2)
         Using l As New Datos.Lote()
             Dim aud = l.Auditar(0, "CREACION")
             Dim id = l.Insertar("INSERT INTO documentos_recepcion_cabecera (" & Campos & ", codigo_estado, idempresa, idauditoria) VALUES (@" & Campos.Replace(", ", ", @") & ", '03', @e, @aud)",
                                 Parametros(BE, Campos, "@e", Datos.IdEmpresa(), "@aud", aud))
-            Detalles(l, id, o)
+            Detalles(l, id, BE)
             l.Confirmar()
             Poner(BE, "Codigo_Recepcion", id)
             Poner(BE, "IdAuditoria", aud)
@@ -68,14 +67,13 @@ Public Class Documento_Recepcion_BL
     End Function
 
     Public Shared Function Actualiza(ByVal BE As Documento_Recepcion_BE) As Boolean
-        Dim o As Object = BE
         Dim id = FilasCompras.Id(Leer(BE, "Codigo_Recepcion"))
         BE.Tipo_Persona = 2
         Using l As New Datos.Lote()
             Dim aud = l.Auditar(FilasCompras.Id(Leer(BE, "IdAuditoria")), "MODIFICACION")
             If l.Ejecutar("UPDATE documentos_recepcion_cabecera SET " & String.Join(", ", Campos.Split(","c).Select(Function(c) c.Trim() & " = @" & c.Trim())) &
                           ", idauditoria = @aud WHERE codigo_recepcion = @id", Parametros(BE, Campos, "@aud", aud, "@id", id)) = 0 Then Return False
-            Detalles(l, id, o)
+            Detalles(l, id, BE)
             l.Confirmar()
         End Using
         Return True
