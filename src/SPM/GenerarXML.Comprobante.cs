@@ -46,12 +46,12 @@ namespace SPM
             XNamespace nResumenBoletas = "urn:sunat:names:specification:ubl:peru:schema:xsd:SummaryDocuments-1";
 
                 XNamespace cac = "urn:oasis:names:specification:ubl:schema:xsd:CommonAggregateComponents-2";
-            XNamespace cac1 = "urn:oasis:names:specification:ubl:schema:xsd:CommonBasicComponents-2";
-            XNamespace cac2 = "urn:oasis:names:specification:ubl:schema:xsd:CommonExtensionComponents-2";
+            XNamespace cbc = "urn:oasis:names:specification:ubl:schema:xsd:CommonBasicComponents-2";
+            XNamespace ext = "urn:oasis:names:specification:ubl:schema:xsd:CommonExtensionComponents-2";
                 XNamespace cac3 = "urn:un:unece:uncefact:documentation:2";
                 XNamespace ds = "http://www.w3.org/2000/09/xmldsig#";
                 XNamespace inqmn = "urn:oasis:names:specification:ubl:schema:xsd:QualifiedDatatypes-2";
-                XNamespace uxt = "urn:sunat:names:specification:ubl:peru:schema:xsd:SunatAggregateComponents-1";
+                XNamespace sac = "urn:sunat:names:specification:ubl:peru:schema:xsd:SunatAggregateComponents-1";
                 XNamespace uxt1 = "urn:un:unece:uncefact:data:specification:UnqualifiedDataTypesSchemaModule:2";
                 XNamespace xsi = "http://www.w3.org/2001/XMLSchema-instance";
 
@@ -104,22 +104,22 @@ namespace SPM
                               new XAttribute(XNamespace.Xmlns + "sac", "urn:sunat:names:specification:ubl:peru:schema:xsd:SunatAggregateComponents-1"),
                              new XAttribute(XNamespace.Xmlns + "xsi", "http://www.w3.org/2001/XMLSchema-instance"),
 
-                             new XElement(cac2 + "UBLExtensions", new XElement(cac2 + "UBLExtension", new XElement(cac2 + "ExtensionContent", "")
+                             new XElement(ext + "UBLExtensions", new XElement(ext + "UBLExtension", new XElement(ext + "ExtensionContent", "")
                                           )),
 
 
-                              new XElement(cac1 + "UBLVersionID", dtCabecera.Rows[0]["cVersionUBL"].ToString().Trim().Trim()),
+                              new XElement(cbc + "UBLVersionID", dtCabecera.Rows[0]["cVersionUBL"].ToString().Trim().Trim()),
 
-                            new XElement(cac1 + "CustomizationID", dtCabecera.Rows[0]["cVersionEstructuraDocumento"].ToString().Trim().Trim()),
-
-
-                            new XElement(cac1 + "ID", dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim().Trim()),
-
-                            new XElement(cac1 + "ReferenceDate", FormatYYYYMMDD(dtCabecera.Rows[0]["cFechaEmision"].ToString().Trim())),
+                            new XElement(cbc + "CustomizationID", dtCabecera.Rows[0]["cVersionEstructuraDocumento"].ToString().Trim().Trim()),
 
 
+                            new XElement(cbc + "ID", dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim().Trim()),
 
-                              new XElement(cac1 + "IssueDate", FormatYYYYMMDD(dtCabecera.Rows[0]["cFechaEmision"].ToString().Trim()))
+                            new XElement(cbc + "ReferenceDate", FormatYYYYMMDD(dtCabecera.Rows[0]["cFechaEmision"].ToString().Trim())),
+
+
+
+                              new XElement(cbc + "IssueDate", FormatYYYYMMDD(dtCabecera.Rows[0]["cFechaEmision"].ToString().Trim()))
                              )
                               ;
                 }
@@ -135,7 +135,7 @@ namespace SPM
                         XElement xOrdenCompra = null;
                         if (ordenCompra.Trim().Length > 0)
                         {
-                            xOrdenCompra = new XElement(cac + "OrderReference", new XElement(cac1 + "ID", dtCabecera.Rows[0]["vcOrdenCompra"].ToString().Trim()));
+                            xOrdenCompra = new XElement(cac + "OrderReference", new XElement(cbc + "ID", dtCabecera.Rows[0]["vcOrdenCompra"].ToString().Trim()));
                         }
 
                         string flagGratuita = dtCabecera.Rows[0]["FlagTransferenciaGratuita"].ToString().Trim();
@@ -145,13 +145,13 @@ namespace SPM
                         // currency code.
                         if (flagGratuita == "S")
                         {
-                            xNota = new XElement(cac1 + "Note",
+                            xNota = new XElement(cbc + "Note",
                                               new XAttribute("languageLocaleID", "1002"),
                                               "TRANSFERENCIA GRATUITA DE UN BIEN Y/O SERVICIO PRESTADO GRATUITAMENTE");
                         }
                         else
                         {
-                            xNota = new XElement(cac1 + "Note",
+                            xNota = new XElement(cbc + "Note",
                                               new XAttribute("languageLocaleID", "1000"),
                                               "SON " + ObjNumLetra.Convertir(dtCabecera.Rows[0]["vcImporteTotal"].ToString(), true, tipomoneda));
                         }
@@ -173,20 +173,20 @@ namespace SPM
                               new XAttribute(XNamespace.Xmlns + "xsi", "http://www.w3.org/2001/XMLSchema-instance"),
 
 
-                       new XElement(cac2 + "UBLExtensions", new XElement(cac2 + "UBLExtension", new XElement(cac2 + "ExtensionContent", "")
+                       new XElement(ext + "UBLExtensions", new XElement(ext + "UBLExtension", new XElement(ext + "ExtensionContent", "")
                                           )),
 
-                              new XElement(cac1 + "UBLVersionID", "2.1"),
+                              new XElement(cbc + "UBLVersionID", "2.1"),
 
 
-                              new XElement(cac1 + "CustomizationID", "2.0"),
+                              new XElement(cbc + "CustomizationID", "2.0"),
 
 
 
-                              new XElement(cac1 + "ID", dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()),
-                              new XElement(cac1 + "IssueDate", FormatYYYYMMDD(dtCabecera.Rows[0]["cFechaEmision"].ToString().Trim())),
-                              new XElement(cac1 + "IssueTime", DateTime.Now.ToString("HH:mm:ss").Trim()),
-                              new XElement(cac1 + "InvoiceTypeCode",
+                              new XElement(cbc + "ID", dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()),
+                              new XElement(cbc + "IssueDate", FormatYYYYMMDD(dtCabecera.Rows[0]["cFechaEmision"].ToString().Trim())),
+                              new XElement(cbc + "IssueTime", DateTime.Now.ToString("HH:mm:ss").Trim()),
+                              new XElement(cbc + "InvoiceTypeCode",
                                               new XAttribute("listID", "0101"),
                                               new XAttribute("listAgencyName", "PE:SUNAT"),
                                               new XAttribute("listName", "Tipo de Documento"),
@@ -197,14 +197,14 @@ namespace SPM
                               xNota,
 
 
-                              new XElement(cac1 + "DocumentCurrencyCode",
+                              new XElement(cbc + "DocumentCurrencyCode",
                                               new XAttribute("listID", "ISO 4217 Alpha"),
                                               new XAttribute("listName", "Currency"),
                                               new XAttribute("listAgencyName", "United Nations Economic Commission for Europe"),
                                               dtCabecera.Rows[0]["cTipoMoneda"].ToString().Trim()
                               ),
                               xOrdenCompra,
-                              new XElement(cac1 + "LineCountNumeric", cantidadDetalle.ToString())//Numero de Items Factura
+                              new XElement(cbc + "LineCountNumeric", cantidadDetalle.ToString())//Numero de Items Factura
                              )
 
 
@@ -224,23 +224,23 @@ namespace SPM
                               new XAttribute(XNamespace.Xmlns + "sac", "urn:sunat:names:specification:ubl:peru:schema:xsd:SunatAggregateComponents-1"),
                               new XAttribute(XNamespace.Xmlns + "udt", "urn:un:unece:uncefact:data:specification:UnqualifiedDataTypesSchemaModule:2"),
                               new XAttribute(XNamespace.Xmlns + "xsi", "http://www.w3.org/2001/XMLSchema-instance"),
-                              new XElement(cac2 + "UBLExtensions", new XElement(cac2 + "UBLExtension", new XElement(cac2 + "ExtensionContent", ""))),
-                              new XElement(cac1 + "UBLVersionID", "2.1"),
-                              new XElement(cac1 + "CustomizationID", "2.0"),
-                              new XElement(cac1 + "ID", dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()),
-                              new XElement(cac1 + "IssueDate", FormatYYYYMMDD(dtCabecera.Rows[0]["cFechaEmision"].ToString().Trim())),
-                              new XElement(cac1 + "IssueTime", DateTime.Now.ToString("HH:mm:ss").Trim()),
-                              new XElement(cac1 + "CreditNoteTypeCode",
+                              new XElement(ext + "UBLExtensions", new XElement(ext + "UBLExtension", new XElement(ext + "ExtensionContent", ""))),
+                              new XElement(cbc + "UBLVersionID", "2.1"),
+                              new XElement(cbc + "CustomizationID", "2.0"),
+                              new XElement(cbc + "ID", dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()),
+                              new XElement(cbc + "IssueDate", FormatYYYYMMDD(dtCabecera.Rows[0]["cFechaEmision"].ToString().Trim())),
+                              new XElement(cbc + "IssueTime", DateTime.Now.ToString("HH:mm:ss").Trim()),
+                              new XElement(cbc + "CreditNoteTypeCode",
                                               new XAttribute("listID", "0101"),
                                               new XAttribute("listAgencyName", "PE:SUNAT"),
                                               new XAttribute("listName", "Tipo de Documento"),
                                               new XAttribute("listURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo01"),
                                               dtCabecera.Rows[0]["cTipoDocumentoEmisor"].ToString().Trim()
                               ),
-                              new XElement(cac1 + "Note",
+                              new XElement(cbc + "Note",
                                               new XAttribute("languageLocaleID", "1000"),
                                               ObjNumLetra.Convertir(dtCabecera.Rows[0]["vcImporteTotal"].ToString(), true, tipomoneda)),
-                              new XElement(cac1 + "DocumentCurrencyCode",
+                              new XElement(cbc + "DocumentCurrencyCode",
                                               new XAttribute("listID", "ISO 4217 Alpha"),
                                               new XAttribute("listName", "Currency"),
                                               new XAttribute("listAgencyName", "United Nations Economic Commission for Europe"),
@@ -262,16 +262,16 @@ namespace SPM
                               new XAttribute(XNamespace.Xmlns + "sac", "urn:sunat:names:specification:ubl:peru:schema:xsd:SunatAggregateComponents-1"),
                               new XAttribute(XNamespace.Xmlns + "udt", "urn:un:unece:uncefact:data:specification:UnqualifiedDataTypesSchemaModule:2"),
                               new XAttribute(XNamespace.Xmlns + "xsi", "http://www.w3.org/2001/XMLSchema-instance"),
-                              new XElement(cac2 + "UBLExtensions", new XElement(cac2 + "UBLExtension", new XElement(cac2 + "ExtensionContent", ""))),
-                              new XElement(cac1 + "UBLVersionID", "2.1"),
-                              new XElement(cac1 + "CustomizationID", "2.0"),
-                              new XElement(cac1 + "ID", dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()),
-                              new XElement(cac1 + "IssueDate", FormatYYYYMMDD(dtCabecera.Rows[0]["cFechaEmision"].ToString().Trim())),
-                              new XElement(cac1 + "IssueTime", DateTime.Now.ToString("HH:mm:ss").Trim()),
-                              new XElement(cac1 + "Note",
+                              new XElement(ext + "UBLExtensions", new XElement(ext + "UBLExtension", new XElement(ext + "ExtensionContent", ""))),
+                              new XElement(cbc + "UBLVersionID", "2.1"),
+                              new XElement(cbc + "CustomizationID", "2.0"),
+                              new XElement(cbc + "ID", dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()),
+                              new XElement(cbc + "IssueDate", FormatYYYYMMDD(dtCabecera.Rows[0]["cFechaEmision"].ToString().Trim())),
+                              new XElement(cbc + "IssueTime", DateTime.Now.ToString("HH:mm:ss").Trim()),
+                              new XElement(cbc + "Note",
                                               new XAttribute("languageLocaleID", "1000"),
                                               ObjNumLetra.Convertir(dtCabecera.Rows[0]["vcImporteTotal"].ToString(), true, tipomoneda)),
-                              new XElement(cac1 + "DocumentCurrencyCode", dtCabecera.Rows[0]["cTipoMoneda"].ToString().Trim())
+                              new XElement(cbc + "DocumentCurrencyCode", dtCabecera.Rows[0]["cTipoMoneda"].ToString().Trim())
                              );
                     }
                 }
@@ -284,17 +284,17 @@ namespace SPM
                     string codigoTipoNota = dtCabecera.Rows[0]["cCodigoTipoNota"].ToString().Trim();
 
                     XElement xDiscrepancia = new XElement(cac + "DiscrepancyResponse",
-                                  new XElement(cac1 + "ReferenceID", dtCabecera.Rows[0]["vcSerieNumeroDocumentoModifica"].ToString().Trim()),
-                                  new XElement(cac1 + "ResponseCode", codigoTipoNota),
-                                  new XElement(cac1 + "Description", dtCabecera.Rows[0]["vcMotivoSustento"].ToString().Trim()));
+                                  new XElement(cbc + "ReferenceID", dtCabecera.Rows[0]["vcSerieNumeroDocumentoModifica"].ToString().Trim()),
+                                  new XElement(cbc + "ResponseCode", codigoTipoNota),
+                                  new XElement(cbc + "Description", dtCabecera.Rows[0]["vcMotivoSustento"].ToString().Trim()));
                     // Add appends at the end, so the order of the Add calls below is the element
                     // order in the file. Reordering them changes the document layout.
                     objXML.Add(xDiscrepancia);
 
                     XElement xReferencia = new XElement(cac + "BillingReference",
                                   new XElement(cac + "InvoiceDocumentReference",
-                                      new XElement(cac1 + "ID", dtCabecera.Rows[0]["vcSerieNumeroDocumentoModifica"].ToString().Trim()),
-                                      new XElement(cac1 + "DocumentTypeCode", dtCabecera.Rows[0]["vcTipoDocumentoModifica"].ToString().Trim())));
+                                      new XElement(cbc + "ID", dtCabecera.Rows[0]["vcSerieNumeroDocumentoModifica"].ToString().Trim()),
+                                      new XElement(cbc + "DocumentTypeCode", dtCabecera.Rows[0]["vcTipoDocumentoModifica"].ToString().Trim())));
                     objXML.Add(xReferencia);
                 }
 
@@ -305,24 +305,24 @@ namespace SPM
                     // "S" plus the document number, and both point their URI at "#S" plus the
                     // number.
                     xFirma = new XElement(cac + "Signature",
-                                  new XElement(cac1 + "ID", "IDSignSP"),
+                                  new XElement(cbc + "ID", "IDSignSP"),
                                   new XElement(cac + "SignatoryParty",
-                                      new XElement(cac + "PartyIdentification", new XElement(cac1 + "ID", dtCabecera.Rows[0]["cRucEmisor"].ToString().Trim())),
-                                      new XElement(cac + "PartyName", new XElement(cac1 + "Name", dtCabecera.Rows[0]["vcRazonSocialEmisor"].ToString().Trim()))),
+                                      new XElement(cac + "PartyIdentification", new XElement(cbc + "ID", dtCabecera.Rows[0]["cRucEmisor"].ToString().Trim())),
+                                      new XElement(cac + "PartyName", new XElement(cbc + "Name", dtCabecera.Rows[0]["vcRazonSocialEmisor"].ToString().Trim()))),
                                   new XElement(cac + "DigitalSignatureAttachment",
                                       new XElement(cac + "ExternalReference",
-                                          new XElement(cac1 + "URI", "#S" + dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()))));
+                                          new XElement(cbc + "URI", "#S" + dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()))));
                 }
                 else
                 {
                     xFirma = new XElement(cac + "Signature",
-                                  new XElement(cac1 + "ID", "S" + dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()),
+                                  new XElement(cbc + "ID", "S" + dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()),
                                   new XElement(cac + "SignatoryParty",
-                                      new XElement(cac + "PartyIdentification", new XElement(cac1 + "ID", dtCabecera.Rows[0]["cRucEmisor"].ToString().Trim())),
-                                      new XElement(cac + "PartyName", new XElement(cac1 + "Name", new XCData("SUNAT")))),
+                                      new XElement(cac + "PartyIdentification", new XElement(cbc + "ID", dtCabecera.Rows[0]["cRucEmisor"].ToString().Trim())),
+                                      new XElement(cac + "PartyName", new XElement(cbc + "Name", new XCData("SUNAT")))),
                                   new XElement(cac + "DigitalSignatureAttachment",
                                       new XElement(cac + "ExternalReference",
-                                          new XElement(cac1 + "URI", "#S" + dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()))));
+                                          new XElement(cbc + "URI", "#S" + dtCabecera.Rows[0]["cNumeroDocumento"].ToString().Trim()))));
                 }
                 // The signature block goes in before the supplier and customer parties, following
                 // the append order described above.
@@ -334,11 +334,11 @@ namespace SPM
                     // In voided lists and summaries the issuer is written with its RUC as
                     // CustomerAssignedAccountID and identity type 6, with the name in CDATA.
                     xEmisor = new XElement(cac + "AccountingSupplierParty",
-                                  new XElement(cac1 + "CustomerAssignedAccountID", dtCabecera.Rows[0]["cRucEmisor"].ToString().Trim()),
-                                  new XElement(cac1 + "AdditionalAccountID", "6"),
+                                  new XElement(cbc + "CustomerAssignedAccountID", dtCabecera.Rows[0]["cRucEmisor"].ToString().Trim()),
+                                  new XElement(cbc + "AdditionalAccountID", "6"),
                                   new XElement(cac + "Party",
                                       new XElement(cac + "PartyLegalEntity",
-                                          new XElement(cac1 + "RegistrationName", new XCData(dtCabecera.Rows[0]["vcRazonSocialEmisor"].ToString().Trim())))));
+                                          new XElement(cbc + "RegistrationName", new XCData(dtCabecera.Rows[0]["vcRazonSocialEmisor"].ToString().Trim())))));
                 }
                 else
                 {
@@ -348,16 +348,16 @@ namespace SPM
                     xEmisor = new XElement(cac + "AccountingSupplierParty",
                                   new XElement(cac + "Party",
                                       new XElement(cac + "PartyIdentification",
-                                          new XElement(cac1 + "ID",
+                                          new XElement(cbc + "ID",
                                               new XAttribute("schemeID", "6"),
                                               new XAttribute("schemeName", "Documento de Identidad"),
                                               new XAttribute("schemeAgencyName", "PE:SUNAT"),
                                               new XAttribute("schemeURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo06"),
                                               dtCabecera.Rows[0]["cRucEmisor"].ToString().Trim())),
-                                      new XElement(cac + "PartyName", new XElement(cac1 + "Name", new XCData(dtCabecera.Rows[0]["vcRazonSocialEmisor"].ToString()))),
+                                      new XElement(cac + "PartyName", new XElement(cbc + "Name", new XCData(dtCabecera.Rows[0]["vcRazonSocialEmisor"].ToString()))),
                                       new XElement(cac + "PartyLegalEntity",
-                                          new XElement(cac1 + "RegistrationName", new XCData(dtCabecera.Rows[0]["vcRazonSocialEmisor"].ToString())),
-                                          new XElement(cac + "RegistrationAddress", new XElement(cac1 + "AddressTypeCode", "0000")))));
+                                          new XElement(cbc + "RegistrationName", new XCData(dtCabecera.Rows[0]["vcRazonSocialEmisor"].ToString())),
+                                          new XElement(cac + "RegistrationAddress", new XElement(cbc + "AddressTypeCode", "0000")))));
                 }
                 objXML.Add(xEmisor);
 
@@ -372,28 +372,28 @@ namespace SPM
                     xAdquiriente = new XElement(cac + "AccountingCustomerParty",
                                   new XElement(cac + "Party",
                                       new XElement(cac + "PartyIdentification",
-                                          new XElement(cac1 + "ID",
+                                          new XElement(cbc + "ID",
                                               new XAttribute("schemeID", dtCabecera.Rows[0]["cTipoDocumentoAdquiriente"].ToString().Trim()),
                                               new XAttribute("schemeName", "Documento de Identidad"),
                                               new XAttribute("schemeAgencyName", "PE:SUNAT"),
                                               new XAttribute("schemeURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo06"),
                                               dtCabecera.Rows[0]["vcRucAdquiriente"].ToString().Trim())),
                                       new XElement(cac + "PartyLegalEntity",
-                                          new XElement(cac1 + "RegistrationName", new XCData(dtCabecera.Rows[0]["vcRazonSocialAdquiriente"].ToString().TrimStart())))));
+                                          new XElement(cbc + "RegistrationName", new XCData(dtCabecera.Rows[0]["vcRazonSocialAdquiriente"].ToString().TrimStart())))));
                 }
                 if (tipoDocAdquiriente == "0" || tipoDocAdquiriente == "-")
                 {
                     xAdquiriente = new XElement(cac + "AccountingCustomerParty",
                                   new XElement(cac + "Party",
                                       new XElement(cac + "PartyIdentification",
-                                          new XElement(cac1 + "ID",
+                                          new XElement(cbc + "ID",
                                               new XAttribute("schemeID", dtCabecera.Rows[0]["cTipoDocumentoAdquiriente"].ToString().Trim()),
                                               new XAttribute("schemeName", "Documento de Identidad"),
                                               new XAttribute("schemeAgencyName", "PE:SUNAT"),
                                               new XAttribute("schemeURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo06"),
                                               dtCabecera.Rows[0]["vcRucAdquiriente"].ToString().Trim())),
                                       new XElement(cac + "PartyLegalEntity",
-                                          new XElement(cac1 + "RegistrationName", new XCData(dtCabecera.Rows[0]["vcRazonSocialAdquiriente"].ToString())))));
+                                          new XElement(cbc + "RegistrationName", new XCData(dtCabecera.Rows[0]["vcRazonSocialAdquiriente"].ToString())))));
                 }
                 objXML.Add(xAdquiriente);
 
@@ -405,16 +405,16 @@ namespace SPM
                     if (formaPago == "001")
                     {
                         XElement xFormaPago = new XElement(cac + "PaymentTerms",
-                                      new XElement(cac1 + "ID", "FormaPago"),
-                                      new XElement(cac1 + "PaymentMeansID", "Contado"));
+                                      new XElement(cbc + "ID", "FormaPago"),
+                                      new XElement(cbc + "PaymentMeansID", "Contado"));
                         objXML.Add(xFormaPago);
                     }
                     else
                     {
                         XElement xFormaPago = new XElement(cac + "PaymentTerms",
-                                      new XElement(cac1 + "ID", "FormaPago"),
-                                      new XElement(cac1 + "PaymentMeansID", "Credito"),
-                                      new XElement(cac1 + "Amount",
+                                      new XElement(cbc + "ID", "FormaPago"),
+                                      new XElement(cbc + "PaymentMeansID", "Credito"),
+                                      new XElement(cbc + "Amount",
                                           new XAttribute("currencyID", tipomoneda),
                                           Convert.ToDecimal(dtCabecera.Rows[0]["vcImporteTotal"].ToString())));
                         objXML.Add(xFormaPago);
@@ -443,12 +443,12 @@ namespace SPM
                             // short-date string.
                             DateTime fechaVencimiento = Convert.ToDateTime(dtCabecera.Rows[0]["cFechaEmision"].ToString().Trim()).AddDays(diasCredito);
                             XElement xCuota = new XElement(cac + "PaymentTerms",
-                                          new XElement(cac1 + "ID", "FormaPago"),
-                                          new XElement(cac1 + "PaymentMeansID", "Credito"),
-                                          new XElement(cac1 + "Amount",
+                                          new XElement(cbc + "ID", "FormaPago"),
+                                          new XElement(cbc + "PaymentMeansID", "Credito"),
+                                          new XElement(cbc + "Amount",
                                               new XAttribute("currencyID", tipomoneda),
                                               Convert.ToDecimal(dtCabecera.Rows[0]["vcImporteTotal"].ToString())),
-                                          new XElement(cac1 + "PaymentDueDate", FormatYYYYMMDD(fechaVencimiento.ToShortDateString())));
+                                          new XElement(cbc + "PaymentDueDate", FormatYYYYMMDD(fechaVencimiento.ToShortDateString())));
                             objXML.Add(xCuota);
                         }
                     }
@@ -484,71 +484,71 @@ namespace SPM
                     if (montoGravadoAbs > 0 && montoInafecto > 0)
                     {
                         xImpuestos = new XElement(cac + "TaxTotal",
-                                      new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
+                                      new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
                                       new XElement(cac + "TaxSubtotal",
-                                          new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(dtCabecera.Rows[0]["vcMontoGravado"].ToString().Trim())))),
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
+                                          new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(dtCabecera.Rows[0]["vcMontoGravado"].ToString().Trim())))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
                                           new XElement(cac + "TaxCategory",
-                                              new XElement(cac1 + "ID",
+                                              new XElement(cbc + "ID",
                                                   new XAttribute("schemeID", "UN/ECE 5305"),
                                                   new XAttribute("schemeName", "Tax Category Identifier"),
                                                   new XAttribute("schemeAgencyName", "United Nations Economic Commission for Europe"),
                                                   "S"),
                                               new XElement(cac + "TaxScheme",
-                                                  new XElement(cac1 + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "1000"),
-                                                  new XElement(cac1 + "Name", "IGV"),
-                                                  new XElement(cac1 + "TaxTypeCode", "VAT")))),
+                                                  new XElement(cbc + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "1000"),
+                                                  new XElement(cbc + "Name", "IGV"),
+                                                  new XElement(cbc + "TaxTypeCode", "VAT")))),
                                       new XElement(cac + "TaxSubtotal",
-                                          new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(montoInafecto))),
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", 0d)),
+                                          new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(montoInafecto))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", 0d)),
                                           new XElement(cac + "TaxCategory",
-                                              new XElement(cac1 + "ID",
+                                              new XElement(cbc + "ID",
                                                   new XAttribute("schemeID", "UN/ECE 5305"),
                                                   new XAttribute("schemeName", "Tax Category Identifier"),
                                                   new XAttribute("schemeAgencyName", "United Nations Economic Commission for Europe"),
                                                   "O"),
                                               new XElement(cac + "TaxScheme",
-                                                  new XElement(cac1 + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "9998"),
-                                                  new XElement(cac1 + "Name", "INA"),
-                                                  new XElement(cac1 + "TaxTypeCode", "FRE")))));
+                                                  new XElement(cbc + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "9998"),
+                                                  new XElement(cbc + "Name", "INA"),
+                                                  new XElement(cbc + "TaxTypeCode", "FRE")))));
                     }
                     if (montoGravadoAbs > 0 && montoInafecto == 0)
                     {
                         xImpuestos = new XElement(cac + "TaxTotal",
-                                      new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
+                                      new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
                                       new XElement(cac + "TaxSubtotal",
-                                          new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(dtCabecera.Rows[0]["vcMontoGravado"].ToString().Trim())))),
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
+                                          new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(dtCabecera.Rows[0]["vcMontoGravado"].ToString().Trim())))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
                                           new XElement(cac + "TaxCategory",
-                                              new XElement(cac1 + "ID",
+                                              new XElement(cbc + "ID",
                                                   new XAttribute("schemeID", "UN/ECE 5305"),
                                                   new XAttribute("schemeName", "Tax Category Identifier"),
                                                   new XAttribute("schemeAgencyName", "United Nations Economic Commission for Europe"),
                                                   "S"),
                                               new XElement(cac + "TaxScheme",
-                                                  new XElement(cac1 + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "1000"),
-                                                  new XElement(cac1 + "Name", "IGV"),
-                                                  new XElement(cac1 + "TaxTypeCode", "VAT")))));
+                                                  new XElement(cbc + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "1000"),
+                                                  new XElement(cbc + "Name", "IGV"),
+                                                  new XElement(cbc + "TaxTypeCode", "VAT")))));
                     }
                     // With only unaffected sales, the header tax is 0.00 and the single subtotal
                     // carries the unaffected base.
                     if (montoInafecto > 0 && montoGravadoAbs == 0)
                     {
                         xImpuestos = new XElement(cac + "TaxTotal",
-                                      new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
+                                      new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
                                       new XElement(cac + "TaxSubtotal",
-                                          new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(montoInafecto))),
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", 0d)),
+                                          new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(montoInafecto))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", 0d)),
                                           new XElement(cac + "TaxCategory",
-                                              new XElement(cac1 + "ID",
+                                              new XElement(cbc + "ID",
                                                   new XAttribute("schemeID", "UN/ECE 5305"),
                                                   new XAttribute("schemeName", "Tax Category Identifier"),
                                                   new XAttribute("schemeAgencyName", "United Nations Economic Commission for Europe"),
                                                   "O"),
                                               new XElement(cac + "TaxScheme",
-                                                  new XElement(cac1 + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "9998"),
-                                                  new XElement(cac1 + "Name", "INA"),
-                                                  new XElement(cac1 + "TaxTypeCode", "FRE")))));
+                                                  new XElement(cbc + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "9998"),
+                                                  new XElement(cbc + "Name", "INA"),
+                                                  new XElement(cbc + "TaxTypeCode", "FRE")))));
                     }
                     // This branch must stay after the two-category branch at 436. When the bag tax
                     // is present it replaces the block built there, so the later assignment is the
@@ -556,48 +556,48 @@ namespace SPM
                     if (montoGravadoAbs > 0 && montoInafecto > 0 && importeIcbper > 0)
                     {
                         xImpuestos = new XElement(cac + "TaxTotal",
-                                      new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
+                                      new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
                                       new XElement(cac + "TaxSubtotal",
-                                          new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(dtCabecera.Rows[0]["vcMontoGravado"].ToString().Trim())))),
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
+                                          new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(dtCabecera.Rows[0]["vcMontoGravado"].ToString().Trim())))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
                                           new XElement(cac + "TaxCategory",
-                                              new XElement(cac1 + "ID",
+                                              new XElement(cbc + "ID",
                                                   new XAttribute("schemeID", "UN/ECE 5305"),
                                                   new XAttribute("schemeName", "Tax Category Identifier"),
                                                   new XAttribute("schemeAgencyName", "United Nations Economic Commission for Europe"),
                                                   "S"),
                                               new XElement(cac + "TaxScheme",
-                                                  new XElement(cac1 + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "1000"),
-                                                  new XElement(cac1 + "Name", "IGV"),
-                                                  new XElement(cac1 + "TaxTypeCode", "VAT")))),
+                                                  new XElement(cbc + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "1000"),
+                                                  new XElement(cbc + "Name", "IGV"),
+                                                  new XElement(cbc + "TaxTypeCode", "VAT")))),
                                       new XElement(cac + "TaxSubtotal",
-                                          new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(montoInafecto))),
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", 0d)),
+                                          new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(montoInafecto))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", 0d)),
                                           new XElement(cac + "TaxCategory",
-                                              new XElement(cac1 + "ID",
+                                              new XElement(cbc + "ID",
                                                   new XAttribute("schemeID", "UN/ECE 5305"),
                                                   new XAttribute("schemeName", "Tax Category Identifier"),
                                                   new XAttribute("schemeAgencyName", "United Nations Economic Commission for Europe"),
                                                   "O"),
                                               new XElement(cac + "TaxScheme",
-                                                  new XElement(cac1 + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "9998"),
-                                                  new XElement(cac1 + "Name", "INA"),
-                                                  new XElement(cac1 + "TaxTypeCode", "FRE")))),
+                                                  new XElement(cbc + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "9998"),
+                                                  new XElement(cbc + "Name", "INA"),
+                                                  new XElement(cbc + "TaxTypeCode", "FRE")))),
                                       new XElement(cac + "TaxSubtotal",
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeIcbper))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeIcbper))),
                                           new XElement(cac + "TaxCategory",
                                               new XElement(cac + "TaxScheme",
-                                                  new XElement(cac1 + "ID", "7152"),
-                                                  new XElement(cac1 + "Name", "ICBPER"),
-                                                  new XElement(cac1 + "TaxTypeCode", "OTH")))),
+                                                  new XElement(cbc + "ID", "7152"),
+                                                  new XElement(cbc + "Name", "ICBPER"),
+                                                  new XElement(cbc + "TaxTypeCode", "OTH")))),
                                       new XElement(cac + "TaxSubtotal",
-                                          new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeIcbper))),
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
+                                          new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeIcbper))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
                                           new XElement(cac + "TaxCategory",
                                               new XElement(cac + "TaxScheme",
-                                                  new XElement(cac1 + "ID", "9996"),
-                                                  new XElement(cac1 + "Name", "GRA"),
-                                                  new XElement(cac1 + "TaxTypeCode", "FRE")))));
+                                                  new XElement(cbc + "ID", "9996"),
+                                                  new XElement(cbc + "Name", "GRA"),
+                                                  new XElement(cbc + "TaxTypeCode", "FRE")))));
                     }
                     // This branch overrides the taxed-only block from 467 when a bag tax amount
                     // exists, so its position after that branch matters. The 7152 subtotal carries
@@ -606,35 +606,35 @@ namespace SPM
                     if (montoGravadoAbs > 0 && montoInafecto == 0 && importeIcbper > 0)
                     {
                         xImpuestos = new XElement(cac + "TaxTotal",
-                                      new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
+                                      new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
                                       new XElement(cac + "TaxSubtotal",
-                                          new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(dtCabecera.Rows[0]["vcMontoGravado"].ToString().Trim())))),
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
+                                          new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(dtCabecera.Rows[0]["vcMontoGravado"].ToString().Trim())))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igv))),
                                           new XElement(cac + "TaxCategory",
-                                              new XElement(cac1 + "ID",
+                                              new XElement(cbc + "ID",
                                                   new XAttribute("schemeID", "UN/ECE 5305"),
                                                   new XAttribute("schemeName", "Tax Category Identifier"),
                                                   new XAttribute("schemeAgencyName", "United Nations Economic Commission for Europe"),
                                                   "S"),
                                               new XElement(cac + "TaxScheme",
-                                                  new XElement(cac1 + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "1000"),
-                                                  new XElement(cac1 + "Name", "IGV"),
-                                                  new XElement(cac1 + "TaxTypeCode", "VAT")))),
+                                                  new XElement(cbc + "ID", new XAttribute("schemeID", "UN/ECE 5305"), new XAttribute("schemeAgencyID", "6"), "1000"),
+                                                  new XElement(cbc + "Name", "IGV"),
+                                                  new XElement(cbc + "TaxTypeCode", "VAT")))),
                                       new XElement(cac + "TaxSubtotal",
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeIcbper))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeIcbper))),
                                           new XElement(cac + "TaxCategory",
                                               new XElement(cac + "TaxScheme",
-                                                  new XElement(cac1 + "ID", "7152"),
-                                                  new XElement(cac1 + "Name", "ICBPER"),
-                                                  new XElement(cac1 + "TaxTypeCode", "OTH")))),
+                                                  new XElement(cbc + "ID", "7152"),
+                                                  new XElement(cbc + "Name", "ICBPER"),
+                                                  new XElement(cbc + "TaxTypeCode", "OTH")))),
                                       new XElement(cac + "TaxSubtotal",
-                                          new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeIcbper))),
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
+                                          new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeIcbper))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
                                           new XElement(cac + "TaxCategory",
                                               new XElement(cac + "TaxScheme",
-                                                  new XElement(cac1 + "ID", "9996"),
-                                                  new XElement(cac1 + "Name", "GRA"),
-                                                  new XElement(cac1 + "TaxTypeCode", "FRE")))));
+                                                  new XElement(cbc + "ID", "9996"),
+                                                  new XElement(cbc + "Name", "GRA"),
+                                                  new XElement(cbc + "TaxTypeCode", "FRE")))));
                     }
                     // When no combination above matched, for example when both taxed and
                     // unaffected amounts are zero, xImpuestos is still null. LINQ to XML ignores a
@@ -661,12 +661,12 @@ namespace SPM
                         // pays the unaffected amount as written in the header.
                         if ((codigoInafecto != "" || dtCabecera.Rows[0]["vcMontoExonerado"].ToString().Trim() != "0") && codigoGravado == "" && codigoExonerado == "")
                         {
-                            xTotales.Add(new XElement(cac1 + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", totalInafecto)));
+                            xTotales.Add(new XElement(cbc + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", totalInafecto)));
                             objXML.Add(xTotales);
                         }
                         if (codigoGratuito != "" && codigoGravado == "" && codigoExonerado == "")
                         {
-                            xTotales.Add(new XElement(cac1 + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))));
+                            xTotales.Add(new XElement(cbc + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))));
                             objXML.Add(xTotales);
                         }
                         if (codigoGravado != "" && codigoGratuito == "" && codigoExonerado == "")
@@ -676,8 +676,8 @@ namespace SPM
                             // even when a taxed code is present.
                             if (flagGratuitaTotal == "S")
                             {
-                                xTotales.Add(new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")));
-                                xTotales.Add(new XElement(cac1 + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")));
+                                xTotales.Add(new XElement(cbc + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")));
+                                xTotales.Add(new XElement(cbc + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")));
                                 objXML.Add(xTotales);
                             }
                             else
@@ -685,9 +685,9 @@ namespace SPM
                                 // For a normal taxed invoice, the line extension is the taxed base
                                 // and the payable amount is the absolute total. For example, a
                                 // base of 100.00 with a total of 118.00 pays 118.00.
-                                xTotales.Add(new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(objCalculosIGV.vcMontoGravado)))));
-                                xTotales.Add(new XElement(cac1 + "TaxInclusiveAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", importeTotal)));
-                                xTotales.Add(new XElement(cac1 + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))));
+                                xTotales.Add(new XElement(cbc + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(objCalculosIGV.vcMontoGravado)))));
+                                xTotales.Add(new XElement(cbc + "TaxInclusiveAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", importeTotal)));
+                                xTotales.Add(new XElement(cbc + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))));
                                 objXML.Add(xTotales);
                             }
                         }
@@ -695,7 +695,7 @@ namespace SPM
                         // payable amount equal to the total is added.
                         if (otrosCargos != "" && xTotales.Parent == null)
                         {
-                            xTotales.Add(new XElement(cac1 + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))));
+                            xTotales.Add(new XElement(cbc + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))));
                             objXML.Add(xTotales);
                         }
                     }
@@ -704,24 +704,24 @@ namespace SPM
                         // Credit notes use LegalMonetaryTotal with allowance, charge and prepaid
                         // fixed at 0.00.
                         XElement xTotales = new XElement(cac + "LegalMonetaryTotal",
-                                      new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(objCalculosIGV.vcMontoGravado)))),
-                                      new XElement(cac1 + "TaxExclusiveAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal) - Math.Abs(igv))),
-                                      new XElement(cac1 + "AllowanceTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
-                                      new XElement(cac1 + "ChargeTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
-                                      new XElement(cac1 + "PrepaidAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
-                                      new XElement(cac1 + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))));
+                                      new XElement(cbc + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(objCalculosIGV.vcMontoGravado)))),
+                                      new XElement(cbc + "TaxExclusiveAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal) - Math.Abs(igv))),
+                                      new XElement(cbc + "AllowanceTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
+                                      new XElement(cbc + "ChargeTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
+                                      new XElement(cbc + "PrepaidAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
+                                      new XElement(cbc + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))));
                         objXML.Add(xTotales);
                     }
                     if (cTipoDocumento == "08")
                     {
                         // Debit notes carry the same figures under RequestedMonetaryTotal.
                         XElement xTotalesSolicitados = new XElement(cac + "RequestedMonetaryTotal",
-                                      new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(objCalculosIGV.vcMontoGravado)))),
-                                      new XElement(cac1 + "TaxExclusiveAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal) - Math.Abs(igv))),
-                                      new XElement(cac1 + "AllowanceTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
-                                      new XElement(cac1 + "ChargeTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
-                                      new XElement(cac1 + "PrepaidAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
-                                      new XElement(cac1 + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))));
+                                      new XElement(cbc + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(objCalculosIGV.vcMontoGravado)))),
+                                      new XElement(cbc + "TaxExclusiveAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal) - Math.Abs(igv))),
+                                      new XElement(cbc + "AllowanceTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
+                                      new XElement(cbc + "ChargeTotalAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
+                                      new XElement(cbc + "PrepaidAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
+                                      new XElement(cbc + "PayableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(importeTotal))));
                         objXML.Add(xTotalesSolicitados);
                     }
                 }
@@ -760,15 +760,15 @@ namespace SPM
                             precios = new XElement[]
                             {
                                 new XElement(cac + "AlternativeConditionPrice",
-                                    new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
-                                    new XElement(cac1 + "PriceTypeCode",
+                                    new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
+                                    new XElement(cbc + "PriceTypeCode",
                                         new XAttribute("listName", "SUNAT:Indicador de Tipo de Precio"),
                                         new XAttribute("listAgencyName", "PE:SUNAT"),
                                         new XAttribute("listURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo16"),
                                         "01")),
                                 new XElement(cac + "AlternativeConditionPrice",
-                                    new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
-                                    new XElement(cac1 + "PriceTypeCode",
+                                    new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
+                                    new XElement(cbc + "PriceTypeCode",
                                         new XAttribute("listName", "Tipo de Precio"),
                                         new XAttribute("listAgencyName", "PE:SUNAT"),
                                         new XAttribute("listURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo16"),
@@ -777,19 +777,19 @@ namespace SPM
                             impuestosItem = new XElement[]
                             {
                                 new XElement(cac + "TaxTotal",
-                                    new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
+                                    new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
                                     new XElement(cac + "TaxSubtotal",
-                                        new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
-                                        new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
-                                        new XElement(cac1 + "Percent", string.Format("{0:0.00}", porceImpuesto)),
+                                        new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
+                                        new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), "0.00"),
+                                        new XElement(cbc + "Percent", string.Format("{0:0.00}", porceImpuesto)),
                                         new XElement(cac + "TaxCategory",
-                                            new XElement(cac1 + "ID", "VAT"),
-                                            new XElement(cac1 + "TaxExemptionReasonCode", row["cCodigoRazonTributo"].ToString().Trim()),
-                                            new XElement(cac1 + "TierRange", "00"),
+                                            new XElement(cbc + "ID", "VAT"),
+                                            new XElement(cbc + "TaxExemptionReasonCode", row["cCodigoRazonTributo"].ToString().Trim()),
+                                            new XElement(cbc + "TierRange", "00"),
                                             new XElement(cac + "TaxScheme",
-                                                new XElement(cac1 + "ID", "1000"),
-                                                new XElement(cac1 + "Name", "IGV"),
-                                                new XElement(cac1 + "TaxTypeCode", "VAT")))))
+                                                new XElement(cbc + "ID", "1000"),
+                                                new XElement(cbc + "Name", "IGV"),
+                                                new XElement(cbc + "TaxTypeCode", "VAT")))))
                             };
                         }
 
@@ -810,8 +810,8 @@ namespace SPM
                                 precios = new XElement[]
                                 {
                                     new XElement(cac + "AlternativeConditionPrice",
-                                        new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
-                                        new XElement(cac1 + "PriceTypeCode",
+                                        new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
+                                        new XElement(cbc + "PriceTypeCode",
                                             new XAttribute("listName", "Tipo de Precio"),
                                             new XAttribute("listAgencyName", "PE:SUNAT"),
                                             new XAttribute("listURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo16"),
@@ -820,18 +820,18 @@ namespace SPM
                                 impuestosItem = new XElement[]
                                 {
                                     new XElement(cac + "TaxTotal",
-                                        new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
+                                        new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
                                         new XElement(cac + "TaxSubtotal",
-                                            new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
-                                            new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
+                                            new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
+                                            new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
                                             new XElement(cac + "TaxCategory",
-                                                new XElement(cac1 + "ID", esInafecto ? "O" : "S"),
-                                                new XElement(cac1 + "Percent", string.Format("{0:0.00}", esInafecto ? 0m : porceImpuesto)),
-                                                new XElement(cac1 + "TaxExemptionReasonCode", row["cCodigoRazonTributo"].ToString().Trim()),
+                                                new XElement(cbc + "ID", esInafecto ? "O" : "S"),
+                                                new XElement(cbc + "Percent", string.Format("{0:0.00}", esInafecto ? 0m : porceImpuesto)),
+                                                new XElement(cbc + "TaxExemptionReasonCode", row["cCodigoRazonTributo"].ToString().Trim()),
                                                 new XElement(cac + "TaxScheme",
-                                                    new XElement(cac1 + "ID", row["cCodigoTributo"].ToString().Trim()),
-                                                    new XElement(cac1 + "Name", row["cNombreTributo"].ToString().Trim()),
-                                                    new XElement(cac1 + "TaxTypeCode", row["cCodigoTributoInternacional"].ToString().Trim())))))
+                                                    new XElement(cbc + "ID", row["cCodigoTributo"].ToString().Trim()),
+                                                    new XElement(cbc + "Name", row["cNombreTributo"].ToString().Trim()),
+                                                    new XElement(cbc + "TaxTypeCode", row["cCodigoTributoInternacional"].ToString().Trim())))))
                                 };
                             }
                             // Lines marked unaffected always use category O, reason 30 and scheme
@@ -842,8 +842,8 @@ namespace SPM
                                 precios = new XElement[]
                                 {
                                     new XElement(cac + "AlternativeConditionPrice",
-                                        new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
-                                        new XElement(cac1 + "PriceTypeCode",
+                                        new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
+                                        new XElement(cbc + "PriceTypeCode",
                                             new XAttribute("listName", "Tipo de Precio"),
                                             new XAttribute("listAgencyName", "PE:SUNAT"),
                                             new XAttribute("listURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo16"),
@@ -852,18 +852,18 @@ namespace SPM
                                 impuestosItem = new XElement[]
                                 {
                                     new XElement(cac + "TaxTotal",
-                                        new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
+                                        new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
                                         new XElement(cac + "TaxSubtotal",
-                                            new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
-                                            new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
+                                            new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
+                                            new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
                                             new XElement(cac + "TaxCategory",
-                                                new XElement(cac1 + "ID", "O"),
-                                                new XElement(cac1 + "Percent", string.Format("{0:0.00}", esInafecto ? 0m : porceImpuesto)),
-                                                new XElement(cac1 + "TaxExemptionReasonCode", "30"),
+                                                new XElement(cbc + "ID", "O"),
+                                                new XElement(cbc + "Percent", string.Format("{0:0.00}", esInafecto ? 0m : porceImpuesto)),
+                                                new XElement(cbc + "TaxExemptionReasonCode", "30"),
                                                 new XElement(cac + "TaxScheme",
-                                                    new XElement(cac1 + "ID", "9998"),
-                                                    new XElement(cac1 + "Name", "INA"),
-                                                    new XElement(cac1 + "TaxTypeCode", "FRE")))))
+                                                    new XElement(cbc + "ID", "9998"),
+                                                    new XElement(cbc + "Name", "INA"),
+                                                    new XElement(cbc + "TaxTypeCode", "FRE")))))
                                 };
                             }
                             // A paid, taxable line is forced to scheme 1000 IGV with category S.
@@ -874,8 +874,8 @@ namespace SPM
                                 precios = new XElement[]
                                 {
                                     new XElement(cac + "AlternativeConditionPrice",
-                                        new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
-                                        new XElement(cac1 + "PriceTypeCode",
+                                        new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
+                                        new XElement(cbc + "PriceTypeCode",
                                             new XAttribute("listName", "Tipo de Precio"),
                                             new XAttribute("listAgencyName", "PE:SUNAT"),
                                             new XAttribute("listURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo16"),
@@ -884,18 +884,18 @@ namespace SPM
                                 impuestosItem = new XElement[]
                                 {
                                     new XElement(cac + "TaxTotal",
-                                        new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
+                                        new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
                                         new XElement(cac + "TaxSubtotal",
-                                            new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
-                                            new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
+                                            new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
+                                            new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
                                             new XElement(cac + "TaxCategory",
-                                                new XElement(cac1 + "ID", "S"),
-                                                new XElement(cac1 + "Percent", string.Format("{0:0.00}", porceImpuesto)),
-                                                new XElement(cac1 + "TaxExemptionReasonCode", row["cCodigoRazonTributo"].ToString().Trim()),
+                                                new XElement(cbc + "ID", "S"),
+                                                new XElement(cbc + "Percent", string.Format("{0:0.00}", porceImpuesto)),
+                                                new XElement(cbc + "TaxExemptionReasonCode", row["cCodigoRazonTributo"].ToString().Trim()),
                                                 new XElement(cac + "TaxScheme",
-                                                    new XElement(cac1 + "ID", "1000"),
-                                                    new XElement(cac1 + "Name", "IGV"),
-                                                    new XElement(cac1 + "TaxTypeCode", "VAT")))))
+                                                    new XElement(cbc + "ID", "1000"),
+                                                    new XElement(cbc + "Name", "IGV"),
+                                                    new XElement(cbc + "TaxTypeCode", "VAT")))))
                                 };
                             }
                             // A free taxable line uses reason 11 and scheme 9996 GRA, and the
@@ -906,8 +906,8 @@ namespace SPM
                                 precios = new XElement[]
                                 {
                                     new XElement(cac + "AlternativeConditionPrice",
-                                        new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
-                                        new XElement(cac1 + "PriceTypeCode",
+                                        new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
+                                        new XElement(cbc + "PriceTypeCode",
                                             new XAttribute("listName", "Tipo de Precio"),
                                             new XAttribute("listAgencyName", "PE:SUNAT"),
                                             new XAttribute("listURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo16"),
@@ -916,17 +916,17 @@ namespace SPM
                                 impuestosItem = new XElement[]
                                 {
                                     new XElement(cac + "TaxTotal",
-                                        new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
+                                        new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
                                         new XElement(cac + "TaxSubtotal",
-                                            new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
-                                            new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
+                                            new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
+                                            new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
                                             new XElement(cac + "TaxCategory",
-                                                new XElement(cac1 + "Percent", string.Format("{0:0.00}", porceImpuesto)),
-                                                new XElement(cac1 + "TaxExemptionReasonCode", "11"),
+                                                new XElement(cbc + "Percent", string.Format("{0:0.00}", porceImpuesto)),
+                                                new XElement(cbc + "TaxExemptionReasonCode", "11"),
                                                 new XElement(cac + "TaxScheme",
-                                                    new XElement(cac1 + "ID", "9996"),
-                                                    new XElement(cac1 + "Name", "GRA"),
-                                                    new XElement(cac1 + "TaxTypeCode", "FRE")))))
+                                                    new XElement(cbc + "ID", "9996"),
+                                                    new XElement(cbc + "Name", "GRA"),
+                                                    new XElement(cbc + "TaxTypeCode", "FRE")))))
                                 };
                             }
                         }
@@ -936,20 +936,20 @@ namespace SPM
                         if (row["vcDescripcionItem"].ToString().Equals("ICBPER BOLSA PLASTICA"))
                         {
                             xLinea = new XElement(cac + "InvoiceLine",
-                                          new XElement(cac1 + "ID", fila + 1),
-                                          new XElement(cac1 + "InvoicedQuantity",
+                                          new XElement(cbc + "ID", fila + 1),
+                                          new XElement(cbc + "InvoicedQuantity",
                                               new XAttribute("unitCode", row["cUnidadMedida"].ToString().Trim()),
                                               new XAttribute("unitCodeListID", "UN/ECE rec 20"),
                                               new XAttribute("unitCodeListAgencyName", "United Nations Economic Commission for Europe"),
                                               string.Format("{0:0.00}", Convert.ToDecimal(row["vcCantidadItem"]))),
-                                          new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
+                                          new XElement(cbc + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
                                           new XElement(cac + "PricingReference", precios),
                                           impuestosItem,
                                           new XElement(cac + "Item",
-                                              new XElement(cac1 + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
-                                              new XElement(cac + "SellersItemIdentification", new XElement(cac1 + "ID", row["cOrdenItem"].ToString().Trim()))),
+                                              new XElement(cbc + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
+                                              new XElement(cac + "SellersItemIdentification", new XElement(cbc + "ID", row["cOrdenItem"].ToString().Trim()))),
                                           new XElement(cac + "Price",
-                                              new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00"))));
+                                              new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00"))));
                         }
                         else
                         {
@@ -962,20 +962,20 @@ namespace SPM
                                 // example, 3 × 10.50 gives 31.50.
                                 totalItem = Convert.ToDecimal(row["vcCantidadItem"].ToString().Trim()) * Convert.ToDecimal(row["vcValorUnitario"].ToString().Trim());
                                 xLinea = new XElement(cac + "InvoiceLine",
-                                              new XElement(cac1 + "ID", fila + 1),
-                                              new XElement(cac1 + "InvoicedQuantity",
+                                              new XElement(cbc + "ID", fila + 1),
+                                              new XElement(cbc + "InvoicedQuantity",
                                                   new XAttribute("unitCode", row["cUnidadMedida"].ToString().Trim()),
                                                   new XAttribute("unitCodeListID", "UN/ECE rec 20"),
                                                   new XAttribute("unitCodeListAgencyName", "United Nations Economic Commission for Europe"),
                                                   string.Format("{0:0.00}", Convert.ToDecimal(row["vcCantidadItem"]))),
-                                              new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(totalItem))),
+                                              new XElement(cbc + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(totalItem))),
                                               new XElement(cac + "PricingReference", precios),
                                               impuestosItem,
                                               new XElement(cac + "Item",
-                                                  new XElement(cac1 + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
-                                                  new XElement(cac + "SellersItemIdentification", new XElement(cac1 + "ID", row["cOrdenItem"].ToString().Trim()))),
+                                                  new XElement(cbc + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
+                                                  new XElement(cac + "SellersItemIdentification", new XElement(cbc + "ID", row["cOrdenItem"].ToString().Trim()))),
                                               new XElement(cac + "Price",
-                                                  new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", row["vcValorUnitario"].ToString().Trim()))));
+                                                  new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", row["vcValorUnitario"].ToString().Trim()))));
                             }
                             // For a row with flag_inafecto "S" and the free flag "N", this branch
                             // runs after the one at 864 and replaces its line. The last matching
@@ -983,40 +983,40 @@ namespace SPM
                             if (flagGratuitaItem == "N")
                             {
                                 xLinea = new XElement(cac + "InvoiceLine",
-                                              new XElement(cac1 + "ID", fila + 1),
-                                              new XElement(cac1 + "InvoicedQuantity",
+                                              new XElement(cbc + "ID", fila + 1),
+                                              new XElement(cbc + "InvoicedQuantity",
                                                   new XAttribute("unitCode", row["cUnidadMedida"].ToString().Trim()),
                                                   new XAttribute("unitCodeListID", "UN/ECE rec 20"),
                                                   new XAttribute("unitCodeListAgencyName", "United Nations Economic Commission for Europe"),
                                                   string.Format("{0:0.00}", Convert.ToDecimal(row["vcCantidadItem"]))),
-                                              new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
+                                              new XElement(cbc + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
                                               new XElement(cac + "PricingReference", precios),
                                               impuestosItem,
                                               new XElement(cac + "Item",
-                                                  new XElement(cac1 + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
-                                                  new XElement(cac + "SellersItemIdentification", new XElement(cac1 + "ID", row["cOrdenItem"].ToString().Trim()))),
+                                                  new XElement(cbc + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
+                                                  new XElement(cac + "SellersItemIdentification", new XElement(cbc + "ID", row["cOrdenItem"].ToString().Trim()))),
                                               new XElement(cac + "Price",
-                                                  new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioSinIgv)))));
+                                                  new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioSinIgv)))));
                             }
                             // A free line reports zero line value and zero price. The reference
                             // price in precios still carries the price with tax.
                             if (flagGratuitaItem == "S")
                             {
                                 xLinea = new XElement(cac + "InvoiceLine",
-                                              new XElement(cac1 + "ID", fila + 1),
-                                              new XElement(cac1 + "InvoicedQuantity",
+                                              new XElement(cbc + "ID", fila + 1),
+                                              new XElement(cbc + "InvoicedQuantity",
                                                   new XAttribute("unitCode", row["cUnidadMedida"].ToString().Trim()),
                                                   new XAttribute("unitCodeListID", "UN/ECE rec 20"),
                                                   new XAttribute("unitCodeListAgencyName", "United Nations Economic Commission for Europe"),
                                                   string.Format("{0:0.00}", Convert.ToDecimal(row["vcCantidadItem"]))),
-                                              new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
+                                              new XElement(cbc + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00")),
                                               new XElement(cac + "PricingReference", precios),
                                               impuestosItem,
                                               new XElement(cac + "Item",
-                                                  new XElement(cac1 + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
-                                                  new XElement(cac + "SellersItemIdentification", new XElement(cac1 + "ID", row["cOrdenItem"].ToString().Trim()))),
+                                                  new XElement(cbc + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
+                                                  new XElement(cac + "SellersItemIdentification", new XElement(cbc + "ID", row["cOrdenItem"].ToString().Trim()))),
                                               new XElement(cac + "Price",
-                                                  new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00"))));
+                                                  new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", "0.00"))));
                             }
                         }
                     }
@@ -1028,37 +1028,37 @@ namespace SPM
                         // Credit note lines keep the row's quantity and unit as given, always use
                         // IGV category S, and use price type 01.
                         xLinea = new XElement(cac + "CreditNoteLine",
-                                      new XElement(cac1 + "ID", fila + 1),
-                                      new XElement(cac1 + "CreditedQuantity",
+                                      new XElement(cbc + "ID", fila + 1),
+                                      new XElement(cbc + "CreditedQuantity",
                                           new XAttribute("unitCode", row["cUnidadMedida"].ToString().Trim()),
                                           row["vcCantidadItem"].ToString().Trim()),
-                                      new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", valorVentaItem)),
+                                      new XElement(cbc + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", valorVentaItem)),
                                       new XElement(cac + "PricingReference",
                                           new XElement(cac + "AlternativeConditionPrice",
-                                              new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
-                                              new XElement(cac1 + "PriceTypeCode",
+                                              new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
+                                              new XElement(cbc + "PriceTypeCode",
                                                   new XAttribute("listName", "Tipo de Precio"),
                                                   new XAttribute("listAgencyName", "PE:SUNAT"),
                                                   new XAttribute("listURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo16"),
                                                   "01"))),
                                       new XElement(cac + "TaxTotal",
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
                                           new XElement(cac + "TaxSubtotal",
-                                              new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
-                                              new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
+                                              new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
+                                              new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
                                               new XElement(cac + "TaxCategory",
-                                                  new XElement(cac1 + "ID", "S"),
-                                                  new XElement(cac1 + "Percent", string.Format("{0:0.00}", porceImpuesto)),
-                                                  new XElement(cac1 + "TaxExemptionReasonCode", row["cCodigoRazonTributo"].ToString().Trim()),
+                                                  new XElement(cbc + "ID", "S"),
+                                                  new XElement(cbc + "Percent", string.Format("{0:0.00}", porceImpuesto)),
+                                                  new XElement(cbc + "TaxExemptionReasonCode", row["cCodigoRazonTributo"].ToString().Trim()),
                                                   new XElement(cac + "TaxScheme",
-                                                      new XElement(cac1 + "ID", "1000"),
-                                                      new XElement(cac1 + "Name", "IGV"),
-                                                      new XElement(cac1 + "TaxTypeCode", "VAT"))))),
+                                                      new XElement(cbc + "ID", "1000"),
+                                                      new XElement(cbc + "Name", "IGV"),
+                                                      new XElement(cbc + "TaxTypeCode", "VAT"))))),
                                       new XElement(cac + "Item",
-                                          new XElement(cac1 + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
-                                          new XElement(cac + "SellersItemIdentification", new XElement(cac1 + "ID", row["cOrdenItem"].ToString().Trim()))),
+                                          new XElement(cbc + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
+                                          new XElement(cac + "SellersItemIdentification", new XElement(cbc + "ID", row["cOrdenItem"].ToString().Trim()))),
                                       new XElement(cac + "Price",
-                                          new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioSinIgv)))));
+                                          new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioSinIgv)))));
                     }
 
                     if (cTipoDocumento == "08")
@@ -1068,37 +1068,37 @@ namespace SPM
                         // Debit note lines always state one unit of NIU. The amounts come from the
                         // row totals.
                         xLinea = new XElement(cac + "DebitNoteLine",
-                                      new XElement(cac1 + "ID", fila + 1),
-                                      new XElement(cac1 + "DebitedQuantity",
+                                      new XElement(cbc + "ID", fila + 1),
+                                      new XElement(cbc + "DebitedQuantity",
                                           new XAttribute("unitCode", "NIU"),
                                           "1.0"),
-                                      new XElement(cac1 + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(valorVentaItem))),
+                                      new XElement(cbc + "LineExtensionAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(valorVentaItem))),
                                       new XElement(cac + "PricingReference",
                                           new XElement(cac + "AlternativeConditionPrice",
-                                              new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
-                                              new XElement(cac1 + "PriceTypeCode",
+                                              new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioConIgv))),
+                                              new XElement(cbc + "PriceTypeCode",
                                                   new XAttribute("listName", "Tipo de Precio"),
                                                   new XAttribute("listAgencyName", "PE:SUNAT"),
                                                   new XAttribute("listURI", "urn:pe:gob:sunat:cpe:see:gem:catalogos:catalogo16"),
                                                   "01"))),
                                       new XElement(cac + "TaxTotal",
-                                          new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
+                                          new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
                                           new XElement(cac + "TaxSubtotal",
-                                              new XElement(cac1 + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
-                                              new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
+                                              new XElement(cbc + "TaxableAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(row["vcValorVentaUnitarioSigv"])))),
+                                              new XElement(cbc + "TaxAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(igvItem))),
                                               new XElement(cac + "TaxCategory",
-                                                  new XElement(cac1 + "ID", "S"),
-                                                  new XElement(cac1 + "Percent", string.Format("{0:0.00}", porceImpuesto)),
-                                                  new XElement(cac1 + "TaxExemptionReasonCode", row["cCodigoRazonTributo"].ToString().Trim()),
+                                                  new XElement(cbc + "ID", "S"),
+                                                  new XElement(cbc + "Percent", string.Format("{0:0.00}", porceImpuesto)),
+                                                  new XElement(cbc + "TaxExemptionReasonCode", row["cCodigoRazonTributo"].ToString().Trim()),
                                                   new XElement(cac + "TaxScheme",
-                                                      new XElement(cac1 + "ID", "1000"),
-                                                      new XElement(cac1 + "Name", "IGV"),
-                                                      new XElement(cac1 + "TaxTypeCode", "VAT"))))),
+                                                      new XElement(cbc + "ID", "1000"),
+                                                      new XElement(cbc + "Name", "IGV"),
+                                                      new XElement(cbc + "TaxTypeCode", "VAT"))))),
                                       new XElement(cac + "Item",
-                                          new XElement(cac1 + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
-                                          new XElement(cac + "SellersItemIdentification", new XElement(cac1 + "ID", row["cOrdenItem"].ToString().Trim()))),
+                                          new XElement(cbc + "Description", new XCData(row["vcDescripcionItem"].ToString().Trim())),
+                                          new XElement(cac + "SellersItemIdentification", new XElement(cbc + "ID", row["cOrdenItem"].ToString().Trim()))),
                                       new XElement(cac + "Price",
-                                          new XElement(cac1 + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioSinIgv)))));
+                                          new XElement(cbc + "PriceAmount", new XAttribute("currencyID", tipomoneda), string.Format("{0:0.00}", Math.Abs(precioSinIgv)))));
                     }
 
                     if (cTipoDocumento == "RA")
@@ -1107,12 +1107,12 @@ namespace SPM
                         // joined by a hyphen. A value without a hyphen leaves one part, so index 1
                         // throws and the whole generation returns false.
                         string[] partesDocumento = row["vcCantidadItem"].ToString().Trim().Split('-');
-                        xLinea = new XElement(uxt + "VoidedDocumentsLine",
-                                      new XElement(cac1 + "LineID", row["cOrdenItem"].ToString().Trim().Trim()),
-                                      new XElement(cac1 + "DocumentTypeCode", row["cUnidadMedida"].ToString().Trim().Trim()),
-                                      new XElement(uxt + "DocumentSerialID", partesDocumento[0].Trim()),
-                                      new XElement(uxt + "DocumentNumberID", partesDocumento[1].Trim()),
-                                      new XElement(uxt + "VoidReasonDescription", row["vcDescripcionItem"].ToString().Trim()));
+                        xLinea = new XElement(sac + "VoidedDocumentsLine",
+                                      new XElement(cbc + "LineID", row["cOrdenItem"].ToString().Trim().Trim()),
+                                      new XElement(cbc + "DocumentTypeCode", row["cUnidadMedida"].ToString().Trim().Trim()),
+                                      new XElement(sac + "DocumentSerialID", partesDocumento[0].Trim()),
+                                      new XElement(sac + "DocumentNumberID", partesDocumento[1].Trim()),
+                                      new XElement(sac + "VoidReasonDescription", row["vcDescripcionItem"].ToString().Trim()));
                     }
 
                     if (cTipoDocumento == "RC")
@@ -1153,9 +1153,9 @@ namespace SPM
                             // branch and writes 0.00 there.
                             if (documento.vcMontoGravado.Trim() != "0.000")
                             {
-                                lstPagos.Add(new XElement(uxt + "BillingPayment",
-                                                 new XElement(cac1 + "PaidAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(documento.vcMontoGravado)))),
-                                                 new XElement(cac1 + "InstructionID", "01")));
+                                lstPagos.Add(new XElement(sac + "BillingPayment",
+                                                 new XElement(cbc + "PaidAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(documento.vcMontoGravado)))),
+                                                 new XElement(cbc + "InstructionID", "01")));
                                 // The tax is computed from the taxed base at the configured rate,
                                 // not read from the stored document. For a base of 100.00 at 18,
                                 // the IGV is 18.00 and the running total becomes 118.00.
@@ -1164,16 +1164,16 @@ namespace SPM
                             }
                             else
                             {
-                                lstPagos.Add(new XElement(uxt + "BillingPayment",
-                                                 new XElement(cac1 + "PaidAmount", new XAttribute("currencyID", "PEN"), "0.00"),
-                                                 new XElement(cac1 + "InstructionID", "01")));
+                                lstPagos.Add(new XElement(sac + "BillingPayment",
+                                                 new XElement(cbc + "PaidAmount", new XAttribute("currencyID", "PEN"), "0.00"),
+                                                 new XElement(cbc + "InstructionID", "01")));
                             }
 
                             if (documento.vcMontoExonerado.Trim() != "0.000")
                             {
-                                lstPagos.Add(new XElement(uxt + "BillingPayment",
-                                                 new XElement(cac1 + "PaidAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(documento.vcMontoExonerado)))),
-                                                 new XElement(cac1 + "InstructionID", "02")));
+                                lstPagos.Add(new XElement(sac + "BillingPayment",
+                                                 new XElement(cbc + "PaidAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", Math.Abs(Convert.ToDecimal(documento.vcMontoExonerado)))),
+                                                 new XElement(cbc + "InstructionID", "02")));
                                 // Exonerated, unaffected and other-charge amounts are added to the
                                 // line total without tax. Taxed 100 plus exonerated 20 plus
                                 // unaffected 5 gives 18 + 125 = 143.00.
@@ -1181,23 +1181,23 @@ namespace SPM
                             }
                             else
                             {
-                                lstPagos.Add(new XElement(uxt + "BillingPayment",
-                                                 new XElement(cac1 + "PaidAmount", new XAttribute("currencyID", "PEN"), "0.00"),
-                                                 new XElement(cac1 + "InstructionID", "02")));
+                                lstPagos.Add(new XElement(sac + "BillingPayment",
+                                                 new XElement(cbc + "PaidAmount", new XAttribute("currencyID", "PEN"), "0.00"),
+                                                 new XElement(cbc + "InstructionID", "02")));
                             }
 
                             if (documento.vcMontoInafecto.Trim() != "0.000")
                             {
-                                lstPagos.Add(new XElement(uxt + "BillingPayment",
-                                                 new XElement(cac1 + "PaidAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", Convert.ToDecimal(documento.vcMontoInafecto))),
-                                                 new XElement(cac1 + "InstructionID", "03")));
+                                lstPagos.Add(new XElement(sac + "BillingPayment",
+                                                 new XElement(cbc + "PaidAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", Convert.ToDecimal(documento.vcMontoInafecto))),
+                                                 new XElement(cbc + "InstructionID", "03")));
                                 totalResumen += Math.Abs(Convert.ToDecimal(documento.vcMontoInafecto));
                             }
                             else
                             {
-                                lstPagos.Add(new XElement(uxt + "BillingPayment",
-                                                 new XElement(cac1 + "PaidAmount", new XAttribute("currencyID", "PEN"), "0.00"),
-                                                 new XElement(cac1 + "InstructionID", "03")));
+                                lstPagos.Add(new XElement(sac + "BillingPayment",
+                                                 new XElement(cbc + "PaidAmount", new XAttribute("currencyID", "PEN"), "0.00"),
+                                                 new XElement(cbc + "InstructionID", "03")));
                             }
 
                             // Other charges are written only when they are neither "0.000" nor
@@ -1208,16 +1208,16 @@ namespace SPM
                                 if (documento.vcOtrosCargos.Trim() != "")
                                 {
                                     lstCargos.Add(new XElement(cac + "AllowanceCharge",
-                                                      new XElement(cac1 + "ChargeIndicator", "true"),
-                                                      new XElement(cac1 + "Amount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", Convert.ToDecimal(documento.vcOtrosCargos)))));
+                                                      new XElement(cbc + "ChargeIndicator", "true"),
+                                                      new XElement(cbc + "Amount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", Convert.ToDecimal(documento.vcOtrosCargos)))));
                                     totalResumen += Math.Abs(Convert.ToDecimal(documento.vcOtrosCargos));
                                 }
                             }
                             else
                             {
                                 lstCargos.Add(new XElement(cac + "AllowanceCharge",
-                                                  new XElement(cac1 + "ChargeIndicator", "true"),
-                                                  new XElement(cac1 + "Amount", new XAttribute("currencyID", "PEN"), "0.00")));
+                                                  new XElement(cbc + "ChargeIndicator", "true"),
+                                                  new XElement(cbc + "Amount", new XAttribute("currencyID", "PEN"), "0.00")));
                             }
                         }
 
@@ -1226,43 +1226,43 @@ namespace SPM
                         XElement[] impuestosResumen = new XElement[]
                         {
                             new XElement(cac + "TaxTotal",
-                                new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", "PEN"), "0.00"),
+                                new XElement(cbc + "TaxAmount", new XAttribute("currencyID", "PEN"), "0.00"),
                                 new XElement(cac + "TaxSubtotal",
-                                    new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", "PEN"), "0.00"),
+                                    new XElement(cbc + "TaxAmount", new XAttribute("currencyID", "PEN"), "0.00"),
                                     new XElement(cac + "TaxCategory",
                                         new XElement(cac + "TaxScheme",
-                                            new XElement(cac1 + "ID", "2000"),
-                                            new XElement(cac1 + "Name", "ISC"),
-                                            new XElement(cac1 + "TaxTypeCode", "EXC"))))),
+                                            new XElement(cbc + "ID", "2000"),
+                                            new XElement(cbc + "Name", "ISC"),
+                                            new XElement(cbc + "TaxTypeCode", "EXC"))))),
                             new XElement(cac + "TaxTotal",
-                                new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", igvResumen)),
+                                new XElement(cbc + "TaxAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", igvResumen)),
                                 new XElement(cac + "TaxSubtotal",
-                                    new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", igvResumen)),
+                                    new XElement(cbc + "TaxAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", igvResumen)),
                                     new XElement(cac + "TaxCategory",
                                         new XElement(cac + "TaxScheme",
-                                            new XElement(cac1 + "ID", "1000"),
-                                            new XElement(cac1 + "Name", "IGV"),
-                                            new XElement(cac1 + "TaxTypeCode", "VAT"))))),
+                                            new XElement(cbc + "ID", "1000"),
+                                            new XElement(cbc + "Name", "IGV"),
+                                            new XElement(cbc + "TaxTypeCode", "VAT"))))),
                             new XElement(cac + "TaxTotal",
-                                new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", "PEN"), "0.00"),
+                                new XElement(cbc + "TaxAmount", new XAttribute("currencyID", "PEN"), "0.00"),
                                 new XElement(cac + "TaxSubtotal",
-                                    new XElement(cac1 + "TaxAmount", new XAttribute("currencyID", "PEN"), "0.00"),
+                                    new XElement(cbc + "TaxAmount", new XAttribute("currencyID", "PEN"), "0.00"),
                                     new XElement(cac + "TaxCategory",
                                         new XElement(cac + "TaxScheme",
-                                            new XElement(cac1 + "ID", "9999"),
-                                            new XElement(cac1 + "Name", "OTROS"),
-                                            new XElement(cac1 + "TaxTypeCode", "OTH")))))
+                                            new XElement(cbc + "ID", "9999"),
+                                            new XElement(cbc + "Name", "OTROS"),
+                                            new XElement(cbc + "TaxTypeCode", "OTH")))))
                         };
 
                         // LineID numbers summary lines from 1 in detail-row order. Voided lines
                         // use cOrdenItem instead.
-                        xLinea = new XElement(uxt + "SummaryDocumentsLine",
-                                      new XElement(cac1 + "LineID", fila + 1),
-                                      new XElement(cac1 + "DocumentTypeCode", row["cOrdenItem"].ToString().Trim()),
-                                      new XElement(uxt + "DocumentSerialID", row["vcDescripcionItem"].ToString().Trim()),
-                                      new XElement(uxt + "StartDocumentNumberID", row["vcCantidadItem"].ToString().Trim()),
-                                      new XElement(uxt + "EndDocumentNumberID", row["cUnidadMedida"].ToString().Trim()),
-                                      new XElement(uxt + "TotalAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", Math.Abs(totalResumen))),
+                        xLinea = new XElement(sac + "SummaryDocumentsLine",
+                                      new XElement(cbc + "LineID", fila + 1),
+                                      new XElement(cbc + "DocumentTypeCode", row["cOrdenItem"].ToString().Trim()),
+                                      new XElement(sac + "DocumentSerialID", row["vcDescripcionItem"].ToString().Trim()),
+                                      new XElement(sac + "StartDocumentNumberID", row["vcCantidadItem"].ToString().Trim()),
+                                      new XElement(sac + "EndDocumentNumberID", row["cUnidadMedida"].ToString().Trim()),
+                                      new XElement(sac + "TotalAmount", new XAttribute("currencyID", "PEN"), string.Format("{0:0.00}", Math.Abs(totalResumen))),
                                       lstPagos,
                                       lstCargos,
                                       impuestosResumen);
