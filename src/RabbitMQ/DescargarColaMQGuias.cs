@@ -81,7 +81,7 @@ namespace RabbitMQ
 
             MD5 md5Hash = MD5.Create();
             // The hash covers the whole decoded text and is what ExisteLlaveHash looks up.
-            string hast = GetMd5Hash(md5Hash, cadena);
+            string hash = GetMd5Hash(md5Hash, cadena);
             if (nombrecola == "guias_slx" || nombrecola == "guias_slx_dev")
             {
                 for (int index = 0; index < cadena.Length; index++)
@@ -133,7 +133,7 @@ namespace RabbitMQ
                     {
                         // true means no row had this hash yet: the message is stored as estado
                         // '09', tipo '3'. Otherwise it is stored as '26', tipo '2'.
-                        if (ExisteLlaveHash(hast, Conexion))
+                        if (ExisteLlaveHash(hash, Conexion))
                         {
                             Sql = " INSERT INTO QUEUE_MQ([queue],fecha,txt,idqueue,estado,IDECOMMERCE,IDORDER,tipo,fechaproceso,[group], MAQUINA,[IDHASH]) VALUES(@queue ,getdate() , @txt,'1','09',@IDECOMMERCE,@IDORDER,'3',GETDATE(),@group,@MAQUINA,@IDHASH) ";
                         }
@@ -150,7 +150,7 @@ namespace RabbitMQ
                     cmd.Parameters.AddWithValue("@IDORDER", IDORDER);
                     cmd.Parameters.AddWithValue("@group", personal);
                     cmd.Parameters.AddWithValue("@MAQUINA", Maquina ?? "");
-                    cmd.Parameters.AddWithValue("@IDHASH", hast);
+                    cmd.Parameters.AddWithValue("@IDHASH", hash);
                     cmd.ExecuteScalar();
                     connection.Close();
                 }

@@ -86,7 +86,7 @@ namespace RabbitMQ
             MD5 md5Hash = MD5.Create();
             // The hash is taken over the full text, so two messages are treated as repeats only
             // when they match character for character.
-            string hast = GetMd5Hash(md5Hash, cadena);
+            string hash = GetMd5Hash(md5Hash, cadena);
             if (nombrecola == "parte_entrada_slx" || nombrecola == "parte_entrada_slx_dev")
             {
                 for (int index = 0; index < cadena.Length; index++)
@@ -137,7 +137,7 @@ namespace RabbitMQ
                         // ExisteLlaveHash returns true only when no row has this hash. A
                         // first-seen message is therefore stored with estado '09' and tipo '3',
                         // and a repeat with estado '26' and tipo '2'.
-                        if (ExisteLlaveHash(hast, Conexion))
+                        if (ExisteLlaveHash(hash, Conexion))
                         {
                             Sql = " INSERT INTO QUEUE_MQ([queue],fecha,txt,idqueue,estado,IDECOMMERCE,IDORDER,tipo,fechaproceso,[group], MAQUINA,[IDHASH]) VALUES(@queue ,getdate() , @txt,'1','09',@IDECOMMERCE,@IDORDER,'3',GETDATE(),@group,@MAQUINA,@IDHASH) ";
                         }
@@ -154,7 +154,7 @@ namespace RabbitMQ
                     cmd.Parameters.AddWithValue("@IDORDER", IDORDER);
                     cmd.Parameters.AddWithValue("@group", personal);
                     cmd.Parameters.AddWithValue("@MAQUINA", Maquina ?? "");
-                    cmd.Parameters.AddWithValue("@IDHASH", hast);
+                    cmd.Parameters.AddWithValue("@IDHASH", hash);
                     // Only the insert's side effect is used; the result of ExecuteScalar is
                     // ignored.
                     cmd.ExecuteScalar();

@@ -75,10 +75,10 @@ namespace RabbitMQ
 
 
 
-            string hast;
+            string hash;
             using (MD5 md5Hash = MD5.Create())
             {
-                hast = GetMd5Hash(md5Hash, cadena);
+                hash = GetMd5Hash(md5Hash, cadena);
             }
             if (nombrecola == "pedidos_down_dev" || nombrecola == "pedidos_down")
             {
@@ -155,7 +155,7 @@ namespace RabbitMQ
                     cmd.Parameters.AddWithValue("@IDORDER", IDORDER);
                     cmd.Parameters.AddWithValue("@idpersona", personal);
                     cmd.Parameters.AddWithValue("@MAQUINA", Maquina ?? "");
-                    cmd.Parameters.AddWithValue("@IDHASH", hast);
+                    cmd.Parameters.AddWithValue("@IDHASH", hash);
                     cmd.ExecuteScalar();
                     connection.Close();
                 }

@@ -84,7 +84,7 @@ namespace RabbitMQ
 
             MD5 md5Hash = MD5.Create();
             // The hash is computed over the text before the "&nbsp;" replacement.
-            string hast = GetMd5Hash(md5Hash, cadena);
+            string hash = GetMd5Hash(md5Hash, cadena);
         }
 
 

@@ -72,7 +72,7 @@ namespace RabbitMQ
 
             DocumentoVentaAsincrono_BL VALIDA_DOC_VTA_UPBL = new DocumentoVentaAsincrono_BL();
             MD5 md5Hash = MD5.Create();
-            string hast = GetMd5Hash(md5Hash, cadena);
+            string hash = GetMd5Hash(md5Hash, cadena);
         }
 
 

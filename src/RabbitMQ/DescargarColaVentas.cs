@@ -85,7 +85,7 @@ namespace RabbitMQ
             Identidad = venta_asincrona_completa.Identidad;
 
             MD5 md5Hash = MD5.Create();
-            string hast = GetMd5Hash(md5Hash, cadena);
+            string hash = GetMd5Hash(md5Hash, cadena);
             SqlConnection connection = new SqlConnection(strconnection);
             using (connection)
             {
@@ -104,7 +104,7 @@ namespace RabbitMQ
                     cmd.Parameters.AddWithValue("@IDORDER", IDORDER ?? "");
                     cmd.Parameters.AddWithValue("@idpersona", personal);
                     cmd.Parameters.AddWithValue("@MAQUINA", Maquina ?? "");
-                    cmd.Parameters.AddWithValue("@IDHASH", hast);
+                    cmd.Parameters.AddWithValue("@IDHASH", hash);
                     // IDMESSAGE receives the branch id, and destination receives Identidad.
                     cmd.Parameters.AddWithValue("@IDMESSAGE", idsucursal);
                     cmd.Parameters.AddWithValue("@destination", Identidad ?? "");

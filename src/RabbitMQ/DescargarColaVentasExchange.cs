@@ -82,7 +82,7 @@ namespace RabbitMQ
             Identidad = venta_asincrona_completa.Identidad;
 
             MD5 md5Hash = MD5.Create();
-            string hast = GetMd5Hash(md5Hash, cadena);
+            string hash = GetMd5Hash(md5Hash, cadena);
             SqlConnection connection = new SqlConnection(strconnection);
             using (connection)
             {
@@ -110,7 +110,7 @@ namespace RabbitMQ
                     cmd.Parameters.AddWithValue("@IDORDER", IDORDER ?? "");
                     cmd.Parameters.AddWithValue("@idpersona", personal);
                     cmd.Parameters.AddWithValue("@MAQUINA", Maquina ?? "");
-                    cmd.Parameters.AddWithValue("@IDHASH", hast);
+                    cmd.Parameters.AddWithValue("@IDHASH", hash);
                     // The branch id is stored in the IDMESSAGE column, and Identidad is stored in
                     // destination.
                     cmd.Parameters.AddWithValue("@IDMESSAGE", idsucursal);
