@@ -75,7 +75,7 @@ namespace RabbitMQ
             string IDORDER = "";
             string IDECOMMERCE = "";
 
-            string personal = "";
+            string grupo = "";
 
 
 
@@ -103,7 +103,7 @@ namespace RabbitMQ
                         // Values not reached stay "".
                         if (cantidad == 13)
                         {
-                            personal = cadena.Substring(posant + 1, pos - posant - 1);
+                            grupo = cadena.Substring(posant + 1, pos - posant - 1);
                         }
                         else if (cantidad == 14)
                         {
@@ -148,7 +148,7 @@ namespace RabbitMQ
                     cmd.Parameters.AddWithValue("@txt", cadena);
                     cmd.Parameters.AddWithValue("@IDECOMMERCE", IDECOMMERCE);
                     cmd.Parameters.AddWithValue("@IDORDER", IDORDER);
-                    cmd.Parameters.AddWithValue("@group", personal);
+                    cmd.Parameters.AddWithValue("@group", grupo);
                     cmd.Parameters.AddWithValue("@MAQUINA", Maquina ?? "");
                     cmd.Parameters.AddWithValue("@IDHASH", hash);
                     cmd.ExecuteScalar();
@@ -193,7 +193,7 @@ namespace RabbitMQ
         /// </summary>
         public bool ExisteLlaveHash(string Llave, string Conexion)
         {
-            bool Existe = false;
+            bool hashNuevo = false;
 
             using (SqlConnection connection = new SqlConnection(Conexion))
             {
@@ -212,11 +212,11 @@ namespace RabbitMQ
 
                                 if (reader.GetInt32(reader.GetOrdinal("cantidad")) == 0)
                                 {
-                                    Existe = true;
+                                    hashNuevo = true;
                                 }
                                 else
                                 {
-                                    Existe = false;
+                                    hashNuevo = false;
                                 }
                             }
                         }
@@ -224,7 +224,7 @@ namespace RabbitMQ
                     }
                 }
             }
-            return Existe;
+            return hashNuevo;
         }
 
 

@@ -79,7 +79,7 @@ namespace RabbitMQ
             string IDORDER = "";
             string IDECOMMERCE = "";
 
-            string personal = "";
+            string grupo = "";
 
 
 
@@ -108,7 +108,7 @@ namespace RabbitMQ
                         // order id. If the text has fewer commas, those values stay "".
                         if (cantidad == 13)
                         {
-                            personal = cadena.Substring(posant + 1, pos - posant - 1);
+                            grupo = cadena.Substring(posant + 1, pos - posant - 1);
                         }
                         else if (cantidad == 14)
                         {
@@ -152,7 +152,7 @@ namespace RabbitMQ
                     cmd.Parameters.AddWithValue("@txt", cadena);
                     cmd.Parameters.AddWithValue("@IDECOMMERCE", IDECOMMERCE);
                     cmd.Parameters.AddWithValue("@IDORDER", IDORDER);
-                    cmd.Parameters.AddWithValue("@group", personal);
+                    cmd.Parameters.AddWithValue("@group", grupo);
                     cmd.Parameters.AddWithValue("@MAQUINA", Maquina ?? "");
                     cmd.Parameters.AddWithValue("@IDHASH", hash);
                     // Only the insert's side effect is used; the result of ExecuteScalar is
@@ -200,7 +200,7 @@ namespace RabbitMQ
         /// </summary>
         public bool ExisteLlaveHash(string Llave, string Conexion)
         {
-            bool Existe = false;
+            bool hashNuevo = false;
 
             using (SqlConnection connection = new SqlConnection(Conexion))
             {
@@ -219,11 +219,11 @@ namespace RabbitMQ
 
                                 if (reader.GetInt32(reader.GetOrdinal("cantidad")) == 0)
                                 {
-                                    Existe = true;
+                                    hashNuevo = true;
                                 }
                                 else
                                 {
-                                    Existe = false;
+                                    hashNuevo = false;
                                 }
                             }
                         }
@@ -231,7 +231,7 @@ namespace RabbitMQ
                     }
                 }
             }
-            return Existe;
+            return hashNuevo;
         }
 
 
