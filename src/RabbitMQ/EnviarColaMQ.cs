@@ -19,8 +19,8 @@ namespace RabbitMQ
         /// <param name="ConexionLocal">Local store of the old program (SQL Server Compact file); not used here.</param>
         public void sendQueue(string cola, object mensaje, string llave, string ConexionMQ, string ConexionLocal, string Maquina)
         {
-            string[] k = (llave ?? "").Split(',');
-            string idorder = k[0], group = k.Length > 1 ? k[1] : "";
+            string[] partesLlave = (llave ?? "").Split(',');
+            string idorder = partesLlave[0], group = partesLlave.Length > 1 ? partesLlave[1] : "";
             var cfg = System.Configuration.ConfigurationManager.AppSettings;
             var txt = new JObject
             {
@@ -80,7 +80,7 @@ namespace RabbitMQ
         public void sendQueueReenvioTransferencias(string cola, string txt, string llave, string ConexionMQ, string Maquina)
         {
             Publicar(cola, txt);
-            string[] k = (llave ?? "").Split(',');
+            string[] partesLlave = (llave ?? "").Split(',');
             using (var cn = new SqlConnection(ConexionMQ))
             {
                 cn.Open();
@@ -88,8 +88,8 @@ namespace RabbitMQ
                     "WHERE idqueue = '2' AND [queue] = @queue AND IDORDER = @IDORDER AND [group] = @group", cn);
                 cmd.Parameters.AddWithValue("@MAQUINA", Maquina ?? "");
                 cmd.Parameters.AddWithValue("@queue", cola);
-                cmd.Parameters.AddWithValue("@IDORDER", k[0]);
-                cmd.Parameters.AddWithValue("@group", k.Length > 1 ? k[1] : "");
+                cmd.Parameters.AddWithValue("@IDORDER", partesLlave[0]);
+                cmd.Parameters.AddWithValue("@group", partesLlave.Length > 1 ? partesLlave[1] : "");
                 cmd.ExecuteNonQuery();
             }
         }
