@@ -28,11 +28,11 @@ namespace SPM.Reporte
                 celdas.Cells.Add(celda);
             }
             var cabeza = new ReportHeaderBand { Name = "DetalleHeader" };
-            var tabla1 = new XRTable(); tabla1.Rows.Add(titulos);
-            Poner(cabeza, tabla1, 0, Ancho, true);
+            var tablaTitulos = new XRTable(); tablaTitulos.Rows.Add(titulos);
+            Poner(cabeza, tablaTitulos, 0, Ancho, true);
             var fila = new DetailBand { Name = "DetalleDetail" };
-            var tabla2 = new XRTable(); tabla2.Rows.Add(celdas);
-            Poner(fila, tabla2, 0, Ancho, true);
+            var tablaCeldas = new XRTable(); tablaCeldas.Rows.Add(celdas);
+            Poner(fila, tablaCeldas, 0, Ancho, true);
             lineas.Bands.AddRange(new Band[] { cabeza, fila });
 
             var footer = new ReportFooterBand { Name = "ReportFooter" };
