@@ -389,7 +389,7 @@ Public Module Definiciones
     ''' Plantilla de guias de traslado; su valor es el de ePlantilla.Guia_Remision.
     ''' </summary>
     Public Enum eGuiaTraslados As Integer
-        ListadoGuiaRemision = 5000
+        ListadoGuiaRemision = ePlantilla.Guia_Remision
     End Enum
 
     ''' <summary>

@@ -1468,7 +1468,7 @@ Partial Public Module General
     ''' Tipo de plantilla de reporte; GuiaRemision vale lo mismo que ePlantilla.Guia_Remision.
     ''' </summary>
     Public Enum eTipoReporte As Integer
-        GuiaRemision = 5000
+        GuiaRemision = ePlantilla.Guia_Remision
     End Enum
 
     ''' <summary>
