@@ -465,7 +465,7 @@ namespace SPM
                 // empty row, since the detail cells draw only left and right borders.
                 PdfPCell pdRowSpace = new PdfPCell();
                 pdRowSpace.Colspan = 7;
-                pdRowSpace.HorizontalAlignment = 1; //0=Left, 1=Centre, 2=Right
+                pdRowSpace.HorizontalAlignment = Element.ALIGN_CENTER;
                 tableHeaderDetail.AddCell(pdRowSpace);
                 Doc.Add(tableHeaderDetail);
 
@@ -602,12 +602,12 @@ namespace SPM
                 // The two blank cells complete a final row of the two-column totals table. Without
                 // them iTextSharp can leave an incomplete last row out.
                 PdfPCell pdCell00 = new PdfPCell();
-                pdCell00.HorizontalAlignment = 1; //0=Left, 1=Centre, 2=Right
+                pdCell00.HorizontalAlignment = Element.ALIGN_CENTER;
                 pdCell00.Border = Rectangle.NO_BORDER;
                 tdblHeaderColor.AddCell(pdCell00);
                 PdfPCell pdCell00_21 = new PdfPCell();
 
-                pdCell00_21.HorizontalAlignment = 1; //0=Left, 1=Centre, 2=Right
+                pdCell00_21.HorizontalAlignment = Element.ALIGN_CENTER;
                 pdCell00_21.Border = Rectangle.NO_BORDER;
                 tdblHeaderColor.AddCell(pdCell00_21);
                 tblQRCode.AddCell(tdblHeaderColor);

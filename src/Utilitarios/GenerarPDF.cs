@@ -277,21 +277,21 @@ namespace Utilitarios
                 // The empty cells above and below the address push the issuer text toward the
                 // middle of its column.
                 PdfPCell cellHeader = new PdfPCell(new Phrase(""));
-                cellHeader.HorizontalAlignment = 1;
+                cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 cellHeader.PaddingLeft = 10;
                 cellHeader.Border = 0;
 
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell();
-                cellHeader.HorizontalAlignment = 1;
+                cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 cellHeader.PaddingLeft = 10;
                 cellHeader.Border = 0;
                 tableHeader.AddCell(cellHeader);
 
 
                 cellHeader = new PdfPCell(new Phrase("EMPRESA EJEMPLO S.A.C. \nAV. PRINCIPAL NRO. 100\nCIUDAD - PROVINCIA - DISTRITO", concepto_normal));
-                cellHeader.HorizontalAlignment = 1;
+                cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 cellHeader.PaddingLeft = 10;
                 cellHeader.Border = 0;
 
@@ -300,7 +300,7 @@ namespace Utilitarios
 
 
                 cellHeader = new PdfPCell();
-                cellHeader.HorizontalAlignment = 1;
+                cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 cellHeader.PaddingLeft = 10;
                 cellHeader.Border = 0;
 
@@ -319,7 +319,7 @@ namespace Utilitarios
 
                 PdfPCell cell2 = new PdfPCell(tableHeader);
                 cell2.Border = 0;
-                cell2.HorizontalAlignment = 1;
+                cell2.HorizontalAlignment = Element.ALIGN_CENTER;
                 cell2.PaddingLeft = 10;
                 cell2.PaddingBottom = 10;
 
@@ -334,39 +334,39 @@ namespace Utilitarios
                 // This box holds the issuer RUC, the document name for the known type codes, and
                 // the series-number. An unknown type code shows only the RUC and the number.
                 cellHeader = new PdfPCell(new Phrase("RUC " + "20000000001", titulo1_bold));
-                cellHeader.HorizontalAlignment = 1;
+                cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 tableHeader.AddCell(cellHeader);
 
                 if (cTipoDocumentoEmisor == "01")
                 {
                     cellHeader = new PdfPCell(new Phrase("FACTURA ELECTRÓNICA", titulo2_bold));
-                    cellHeader.HorizontalAlignment = 1;
+                    cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                     tableHeader.AddCell(cellHeader);
                 }
 
                 if (cTipoDocumentoEmisor == "03")
                 {
                     cellHeader = new PdfPCell(new Phrase("BOLETA ELECTRÓNICA", titulo2_bold));
-                    cellHeader.HorizontalAlignment = 1;
+                    cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                     tableHeader.AddCell(cellHeader);
                 }
 
                 if (cTipoDocumentoEmisor == "07")
                 {
                     cellHeader = new PdfPCell(new Phrase("NOTA DE CRÉDITO ELECTRÓNICA", titulo2_bold));
-                    cellHeader.HorizontalAlignment = 1;
+                    cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                     tableHeader.AddCell(cellHeader);
                 }
                 if (cTipoDocumentoEmisor == "08")
                 {
                     cellHeader = new PdfPCell(new Phrase("NOTA DE DÉBITO ELECTRÓNICA", titulo2_bold));
-                    cellHeader.HorizontalAlignment = 1;
+                    cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                     tableHeader.AddCell(cellHeader);
                 }
 
 
                 cellHeader = new PdfPCell(new Phrase(cNumeroDocumento, titulo2_bold));
-                cellHeader.HorizontalAlignment = 1;
+                cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 tableHeader.AddCell(cellHeader);
 
 
@@ -396,12 +396,12 @@ namespace Utilitarios
                 cellHeader = new PdfPCell(new Phrase("Cliente   :", concepto_bold));
                 cellHeader.Border = 12;
                 // Alignment 2 is right, 0 is left and 1 is centre.
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell(new Phrase("Direccion :", concepto_bold));
                 cellHeader.Border = 12;
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cell2 = new PdfPCell(tableHeader);
@@ -416,13 +416,13 @@ namespace Utilitarios
                 tableHeader.AddCell(cellHeader);
                 cellHeader = new PdfPCell(new Phrase(vcRazonSocialAdquiriente, concepto_normal));
                 cellHeader.Border = 12;
-                cellHeader.HorizontalAlignment = 0;
+                cellHeader.HorizontalAlignment = Element.ALIGN_LEFT;
                 tableHeader.AddCell(cellHeader);
 
 
                 cellHeader = new PdfPCell(new Phrase(vcDireccionAdquiriente, concepto_normal));
                 cellHeader.Border = 12;
-                cellHeader.HorizontalAlignment = 0;
+                cellHeader.HorizontalAlignment = Element.ALIGN_LEFT;
                 tableHeader.AddCell(cellHeader);
 
 
@@ -440,14 +440,14 @@ namespace Utilitarios
                 tableHeader.AddCell(cellHeader);
                 cellHeader = new PdfPCell(new Phrase("Fecha : ", concepto_bold));
                 cellHeader.Border = 12;
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 // The label comes from the type logic above. It is empty for unknown document
                 // types.
                 cellHeader = new PdfPCell(new Phrase(ruc + " : ", concepto_bold));
                 cellHeader.Border = 12;
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
 
@@ -467,13 +467,13 @@ namespace Utilitarios
                 tableHeader.AddCell(cellHeader);
                 cellHeader = new PdfPCell(new Phrase(cFechaEmision, concepto_normal));
                 cellHeader.Border = 12;
-                cellHeader.HorizontalAlignment = 0;
+                cellHeader.HorizontalAlignment = Element.ALIGN_LEFT;
                 tableHeader.AddCell(cellHeader);
 
 
                 cellHeader = new PdfPCell(new Phrase(vcRucAdquiriente, concepto_normal));
                 cellHeader.Border = 12;
-                cellHeader.HorizontalAlignment = 0;
+                cellHeader.HorizontalAlignment = Element.ALIGN_LEFT;
                 tableHeader.AddCell(cellHeader);
 
                 cell2 = new PdfPCell(tableHeader);
@@ -650,7 +650,7 @@ namespace Utilitarios
                 // A single cell spanning all seven columns closes the table under the last item.
                 // With no items, it sits right under the heading row.
                 cellDetallesFot.Colspan = 7;
-                cellDetallesFot.HorizontalAlignment = 1;
+                cellDetallesFot.HorizontalAlignment = Element.ALIGN_CENTER;
 
 
                 tableDetalles.AddCell(cellDetallesFot);
@@ -770,65 +770,65 @@ namespace Utilitarios
                 tableHeader.LockedWidth = true;
 
                 cellHeader = new PdfPCell(new Phrase("Dscto Global Apl", concepto_bold));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
 
                 cellHeader = new PdfPCell(new Phrase(String.Format("{0:0,0.00}", Convert.ToDecimal(vcMontoDescuento)), concepto_normal));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell(new Phrase("Op. gravada", concepto_bold));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell(new Phrase(String.Format("{0:0,0.00}", Convert.ToDecimal(vcMontoGravado)), concepto_normal));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell(new Phrase("Op. inafecta", concepto_bold));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 // Unaffected and exempt operations always print as 0.00, whatever the header's
                 // vcMontoInafecto and vcMontoExonerado hold.
                 cellHeader = new PdfPCell(new Phrase("0.00", concepto_normal));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell(new Phrase("Op. exonerada", concepto_bold));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell(new Phrase("0.00", concepto_normal));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell(new Phrase("IGV", concepto_bold));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell(new Phrase(String.Format("{0:0,0.00}", Convert.ToDecimal(vcMontoIGV)), concepto_normal));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell(new Phrase("IMPORTE TOTAL", concepto_bold));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell(new Phrase(String.Format("{0:0,0.00}", Convert.ToDecimal(vcImporteTotal)), concepto_normal));
-                cellHeader.HorizontalAlignment = 2;
+                cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 // Two empty borderless cells finish the grid of two-column rows after the seven
                 // label-value pairs.
                 cellHeader = new PdfPCell();
-                cellHeader.HorizontalAlignment = 1;
+                cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 cellHeader.Border = 0;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell();
-                cellHeader.HorizontalAlignment = 1;
+                cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 cellHeader.Border = 0;
                 tableHeader.AddCell(cellHeader);
 
