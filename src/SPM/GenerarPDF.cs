@@ -156,7 +156,7 @@ namespace SPM
                 // division fractional.
                 Logo.ScalePercent((150f / Logo.Width * 100f));
                 PdfPCell cellImagen0 = new PdfPCell(Logo);
-                cellImagen0.Border = 0;
+                cellImagen0.Border = Rectangle.NO_BORDER;
                 tblCabecera.AddCell(cellImagen0);
                 PdfPTable tdblFactura1 = new PdfPTable(1);
                 tdblFactura1.DefaultCell.Border = Rectangle.NO_BORDER;

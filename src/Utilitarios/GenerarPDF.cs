@@ -234,7 +234,7 @@ namespace Utilitarios
                 // Relative widths 100:320:100 give the logo column and the RUC box about a fifth
                 // of the width each, and the issuer block the middle.
                 tableCabecera.SetWidths(new float[] { 100F, 320F, 100F });
-                tableCabecera.DefaultCell.Border = 0;
+                tableCabecera.DefaultCell.Border = Rectangle.NO_BORDER;
 
 
                 Phrase phrase = null;
@@ -262,7 +262,7 @@ namespace Utilitarios
 
 
                 PdfPCell cell = new PdfPCell(gif);
-                cell.Border = 0;
+                cell.Border = Rectangle.NO_BORDER;
                 tableCabecera.AddCell(cell);
 
 
@@ -272,28 +272,28 @@ namespace Utilitarios
 
 
                 PdfPTable tableHeader = new PdfPTable(1);
-                tableHeader.DefaultCell.Border = 0;
+                tableHeader.DefaultCell.Border = Rectangle.NO_BORDER;
 
                 // The empty cells above and below the address push the issuer text toward the
                 // middle of its column.
                 PdfPCell cellHeader = new PdfPCell(new Phrase(""));
                 cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 cellHeader.PaddingLeft = 10;
-                cellHeader.Border = 0;
+                cellHeader.Border = Rectangle.NO_BORDER;
 
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell();
                 cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 cellHeader.PaddingLeft = 10;
-                cellHeader.Border = 0;
+                cellHeader.Border = Rectangle.NO_BORDER;
                 tableHeader.AddCell(cellHeader);
 
 
                 cellHeader = new PdfPCell(new Phrase("EMPRESA EJEMPLO S.A.C. \nAV. PRINCIPAL NRO. 100\nCIUDAD - PROVINCIA - DISTRITO", concepto_normal));
                 cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 cellHeader.PaddingLeft = 10;
-                cellHeader.Border = 0;
+                cellHeader.Border = Rectangle.NO_BORDER;
 
 
                 tableHeader.AddCell(cellHeader);
@@ -302,7 +302,7 @@ namespace Utilitarios
                 cellHeader = new PdfPCell();
                 cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
                 cellHeader.PaddingLeft = 10;
-                cellHeader.Border = 0;
+                cellHeader.Border = Rectangle.NO_BORDER;
 
                 tableHeader.AddCell(cellHeader);
 
@@ -318,7 +318,7 @@ namespace Utilitarios
 
 
                 PdfPCell cell2 = new PdfPCell(tableHeader);
-                cell2.Border = 0;
+                cell2.Border = Rectangle.NO_BORDER;
                 cell2.HorizontalAlignment = Element.ALIGN_CENTER;
                 cell2.PaddingLeft = 10;
                 cell2.PaddingBottom = 10;
@@ -381,26 +381,26 @@ namespace Utilitarios
                 // Border 15 is the bitmask of all four sides (top 1, bottom 2, left 4, right 8).
                 // The inner cells use 12, left plus right, so stacked cells read as one boxed
                 // block.
-                table.DefaultCell.Border = 15;
+                table.DefaultCell.Border = Rectangle.BOX;
                 table.SpacingAfter = 10F;
 
 
 
                 tableHeader = new PdfPTable(1);
-                tableHeader.DefaultCell.Border = 15;
+                tableHeader.DefaultCell.Border = Rectangle.BOX;
 
                 // Each of the four sub-tables starts with an empty cell, so the label rows and
                 // value rows stay level across columns.
                 cellHeader = new PdfPCell();
                 tableHeader.AddCell(cellHeader);
                 cellHeader = new PdfPCell(new Phrase("Cliente   :", concepto_bold));
-                cellHeader.Border = 12;
+                cellHeader.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                 // Alignment 2 is right, 0 is left and 1 is centre.
                 cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell(new Phrase("Direccion :", concepto_bold));
-                cellHeader.Border = 12;
+                cellHeader.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                 cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
@@ -410,18 +410,18 @@ namespace Utilitarios
 
 
                 tableHeader = new PdfPTable(1);
-                tableHeader.DefaultCell.Border = 15;
+                tableHeader.DefaultCell.Border = Rectangle.BOX;
 
                 cellHeader = new PdfPCell();
                 tableHeader.AddCell(cellHeader);
                 cellHeader = new PdfPCell(new Phrase(vcRazonSocialAdquiriente, concepto_normal));
-                cellHeader.Border = 12;
+                cellHeader.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                 cellHeader.HorizontalAlignment = Element.ALIGN_LEFT;
                 tableHeader.AddCell(cellHeader);
 
 
                 cellHeader = new PdfPCell(new Phrase(vcDireccionAdquiriente, concepto_normal));
-                cellHeader.Border = 12;
+                cellHeader.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                 cellHeader.HorizontalAlignment = Element.ALIGN_LEFT;
                 tableHeader.AddCell(cellHeader);
 
@@ -434,19 +434,19 @@ namespace Utilitarios
 
 
                 tableHeader = new PdfPTable(1);
-                tableHeader.DefaultCell.Border = 15;
+                tableHeader.DefaultCell.Border = Rectangle.BOX;
 
                 cellHeader = new PdfPCell();
                 tableHeader.AddCell(cellHeader);
                 cellHeader = new PdfPCell(new Phrase("Fecha : ", concepto_bold));
-                cellHeader.Border = 12;
+                cellHeader.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                 cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
                 // The label comes from the type logic above. It is empty for unknown document
                 // types.
                 cellHeader = new PdfPCell(new Phrase(ruc + " : ", concepto_bold));
-                cellHeader.Border = 12;
+                cellHeader.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                 cellHeader.HorizontalAlignment = Element.ALIGN_RIGHT;
                 tableHeader.AddCell(cellHeader);
 
@@ -461,18 +461,18 @@ namespace Utilitarios
 
 
                 tableHeader = new PdfPTable(1);
-                tableHeader.DefaultCell.Border = 15;
+                tableHeader.DefaultCell.Border = Rectangle.BOX;
 
                 cellHeader = new PdfPCell();
                 tableHeader.AddCell(cellHeader);
                 cellHeader = new PdfPCell(new Phrase(cFechaEmision, concepto_normal));
-                cellHeader.Border = 12;
+                cellHeader.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                 cellHeader.HorizontalAlignment = Element.ALIGN_LEFT;
                 tableHeader.AddCell(cellHeader);
 
 
                 cellHeader = new PdfPCell(new Phrase(vcRucAdquiriente, concepto_normal));
-                cellHeader.Border = 12;
+                cellHeader.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                 cellHeader.HorizontalAlignment = Element.ALIGN_LEFT;
                 tableHeader.AddCell(cellHeader);
 
@@ -492,7 +492,7 @@ namespace Utilitarios
                 tableDetalles.WidthPercentage = 100;
                 tableDetalles.SetWidths(new float[] { 20F, 40F, 8F, 10F, 10F, 10F, 10F });
                 tableDetalles.SpacingAfter = 40F;
-                tableDetalles.DefaultCell.Border = 15;
+                tableDetalles.DefaultCell.Border = Rectangle.BOX;
 
                 PdfPCell cellHeaderD = new PdfPCell(new Phrase("Código", concepto_bold));
                 cellHeaderD.HorizontalAlignment = Element.ALIGN_CENTER;
@@ -588,7 +588,7 @@ namespace Utilitarios
                     PdfPCell cellDetalles = new PdfPCell(new Phrase(row["cOrdenItem"].ToString(), concepto_normal));
                     cellDetalles.HorizontalAlignment = Element.ALIGN_CENTER;
                     cellDetalles.PaddingLeft = 10;
-                    cellDetalles.Border = 12;
+                    cellDetalles.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                     tableDetalles.AddCell(cellDetalles);
 
 
@@ -598,20 +598,20 @@ namespace Utilitarios
                     cellDetalles = new PdfPCell(miphrase);
                     cellDetalles.HorizontalAlignment = Element.ALIGN_LEFT;
                     cellDetalles.PaddingLeft = 10;
-                    cellDetalles.Border = 12;
+                    cellDetalles.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                     tableDetalles.AddCell(cellDetalles);
 
                     cellDetalles = new PdfPCell(new Phrase("NIU", concepto_normal));
                     cellDetalles.HorizontalAlignment = Element.ALIGN_LEFT;
                     cellDetalles.PaddingLeft = 10;
-                    cellDetalles.Border = 12;
+                    cellDetalles.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                     tableDetalles.AddCell(cellDetalles);
 
 
                     cellDetalles = new PdfPCell(new Phrase(row["vcCantidadItem"].ToString(), concepto_normal));
                     cellDetalles.HorizontalAlignment = Element.ALIGN_CENTER;
                     cellDetalles.PaddingLeft = 10;
-                    cellDetalles.Border = 12;
+                    cellDetalles.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                     tableDetalles.AddCell(cellDetalles);
 
 
@@ -620,13 +620,13 @@ namespace Utilitarios
                     cellDetalles = new PdfPCell(new Phrase(String.Format("{0:0.00}", row["vcValorUnitario"].ToString()), concepto_normal));
                     cellDetalles.HorizontalAlignment = Element.ALIGN_CENTER;
                     cellDetalles.PaddingLeft = 10;
-                    cellDetalles.Border = 12;
+                    cellDetalles.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                     tableDetalles.AddCell(cellDetalles);
 
                     cellDetalles = new PdfPCell(new Phrase(String.Format("{0:0.00}", row["vcMontoDescuentoItem"].ToString()), concepto_normal));
                     cellDetalles.HorizontalAlignment = Element.ALIGN_CENTER;
                     cellDetalles.PaddingLeft = 10;
-                    cellDetalles.Border = 12;
+                    cellDetalles.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                     tableDetalles.AddCell(cellDetalles);
 
 
@@ -634,7 +634,7 @@ namespace Utilitarios
                     // decimals apply. For example, 1234.5 prints as "1,234.50".
                     cellDetalles = new PdfPCell(new Phrase(String.Format("{0:0,0.00}", Convert.ToDecimal(row["vcValorVentaItemCigv"].ToString())), concepto_normal));
                     cellDetalles.HorizontalAlignment = Element.ALIGN_RIGHT;
-                    cellDetalles.Border = 12;
+                    cellDetalles.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                     tableDetalles.AddCell(cellDetalles);
 
 
@@ -667,10 +667,10 @@ namespace Utilitarios
                 // the middle and the totals on the right.
                 tableFooter.SetWidths(new[] { 350, 150, 250 });
                 tableFooter.SpacingAfter = 10F;
-                tableFooter.DefaultCell.Border = 0;
+                tableFooter.DefaultCell.Border = Rectangle.NO_BORDER;
 
                 tableHeader = new PdfPTable(1);
-                tableHeader.DefaultCell.Border = 0;
+                tableHeader.DefaultCell.Border = Rectangle.NO_BORDER;
 
 
                 Phrase phraseFooter = new Phrase();
@@ -680,7 +680,7 @@ namespace Utilitarios
 
                 cellHeader = new PdfPCell(phraseFooter);
 
-                cellHeader.Border = 0;
+                cellHeader.Border = Rectangle.NO_BORDER;
 
 
                 tableHeader.AddCell(cellHeader);
@@ -732,7 +732,7 @@ namespace Utilitarios
 
                 cellHeader = new PdfPCell(gif1);
                 cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
-                cellHeader.Border = 0;
+                cellHeader.Border = Rectangle.NO_BORDER;
                 tableHeader.AddCell(cellHeader);
 
                 Phrase phraseQR = new Phrase();
@@ -741,7 +741,7 @@ namespace Utilitarios
                 phraseQR.Add(new Chunk("para consultar el documento ingrese a : ", concepto_normal));
                 phraseQR.Add(new Chunk("http://cpe.tienda.example", concepto_azul));
                 cellHeader = new PdfPCell(phraseQR);
-                cellHeader.Border = 0;
+                cellHeader.Border = Rectangle.NO_BORDER;
                 cellHeader.VerticalAlignment = Element.ALIGN_TOP;
                 tableHeader.AddCell(cellHeader);
 
@@ -750,13 +750,13 @@ namespace Utilitarios
 
 
                 cell2 = new PdfPCell(tableHeader);
-                cell2.Border = 0;
+                cell2.Border = Rectangle.NO_BORDER;
                 tableFooter.AddCell(cell2);
 
 
 
                 cell2 = new PdfPCell();
-                cell2.Border = 0;
+                cell2.Border = Rectangle.NO_BORDER;
                 tableFooter.AddCell(cell2);
 
                 tableHeader = new PdfPTable(2);
@@ -824,12 +824,12 @@ namespace Utilitarios
                 // label-value pairs.
                 cellHeader = new PdfPCell();
                 cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
-                cellHeader.Border = 0;
+                cellHeader.Border = Rectangle.NO_BORDER;
                 tableHeader.AddCell(cellHeader);
 
                 cellHeader = new PdfPCell();
                 cellHeader.HorizontalAlignment = Element.ALIGN_CENTER;
-                cellHeader.Border = 0;
+                cellHeader.Border = Rectangle.NO_BORDER;
                 tableHeader.AddCell(cellHeader);
 
 
