@@ -342,7 +342,7 @@ namespace SPM
                 // ToShortDateString already drops the time, so this Replace only matters if the
                 // text still holds a Spanish-culture midnight suffix. Otherwise the date passes
                 // through unchanged.
-                pd_cabecera = new PdfPCell(new Phrase(cFecha.ToString().Replace("12:00:00 a.m.", ""), FontTexto));
+                pd_cabecera = new PdfPCell(new Phrase(cFecha.Replace("12:00:00 a.m.", ""), FontTexto));
                 pd_cabecera.Border = Rectangle.LEFT_BORDER | Rectangle.RIGHT_BORDER;
                 pd_cabecera.HorizontalAlignment = Element.ALIGN_LEFT;
                 tdblHeaderColor.AddCell(pd_cabecera);
