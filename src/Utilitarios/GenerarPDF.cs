@@ -695,9 +695,8 @@ namespace Utilitarios
                 hints.Add(EncodeHintType.ERROR_CORRECTION, ErrorCorrectionLevel.Q);
 
 
-                String text = vcFirmaDigital;
                 // The QR bitmap is requested at 130 by 130 pixels before being placed in the PDF.
-                BarcodeQRCodeQR qRCode = new BarcodeQRCodeQR(text, 130, 130, hints);
+                BarcodeQRCodeQR qRCode = new BarcodeQRCodeQR(vcFirmaDigital, 130, 130, hints);
                 System.Drawing.Image image = qRCode.GetImage();
                 // code is your bitmap
                 System.Drawing.Bitmap code = new System.Drawing.Bitmap(image);
