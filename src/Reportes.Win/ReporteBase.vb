@@ -11,7 +11,7 @@ Imports DevExpress.XtraReports.UI.PivotGrid
 Public Class ReporteBase
     Inherits XtraReport
 
-    Const Ancho As Single = 650.0F
+    Protected Const Ancho As Single = 650.0F
 
     ''' <summary>The connection the callers point at the application database.</summary>
     Public SqlConnection1 As New SqlClient.SqlConnection()

@@ -71,7 +71,7 @@ Public Class Rpt_Transferencia
     Public XrSubreport1 As New XRSubreport With {.Name = "XrSubreport1"}
     Public Sub New()
         Disenar("Transferencia", "empresa,ruc,fecha,documento,concepto,tipo_cambio", "origen_destino,origen_destino_desc,banco,cuenta,moneda,importe")
-        Agregar(ReportFooter, XrSubreport1, 0, 650)
+        Agregar(ReportFooter, XrSubreport1, 0, Ancho)
     End Sub
 End Class
 
@@ -101,7 +101,7 @@ Public Class Rpt_Orden_Desarrollo
     Public XrSubreport1 As New XRSubreport With {.Name = "XrSubreport1"}
     Public Sub New()
         Disenar("Orden de desarrollo", "", "*")
-        Agregar(ReportFooter, XrSubreport1, 0, 650)
+        Agregar(ReportFooter, XrSubreport1, 0, Ancho)
     End Sub
 End Class
 
@@ -110,7 +110,7 @@ Public Class Rpt_Orden_Desarrollo_Receta
     Public XrSubreport1 As New XRSubreport With {.Name = "XrSubreport1"}
     Public Sub New()
         Disenar("Receta", "", "*")
-        Agregar(ReportFooter, XrSubreport1, 0, 650)
+        Agregar(ReportFooter, XrSubreport1, 0, Ancho)
     End Sub
 End Class
 
