@@ -130,11 +130,11 @@ Public Class Man_Usuario
     Sub Exportar()
         ' The temp name gets a suffix, giving a path like "tmp1A2.tmp_Grupos.xls", so each export
         ' writes a new file.
-        Dim folderDir As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Grupos.xls"
-        GridView2.ExportToXls(folderDir)
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Grupos.xls"
+        GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.
-        Process.Start(folderDir)
+        Process.Start(archivo)
     End Sub
 
     Sub Auditoria(ByVal ID As Integer)
