@@ -39,10 +39,10 @@ Public Class MotorPromocionesReporteVentasManuales
 
         ' The export goes to a new path next to the temp file and then opens with the program
         ' associated with .xls.
-        Dim carpetagenerada As String = My.Computer.FileSystem.GetTempFileName.ToString() + "_MotorPromociones.xls"
-        gvPrincipal.ExportToXls(carpetagenerada)
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString() + "_MotorPromociones.xls"
+        gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
-        System.Diagnostics.Process.Start(carpetagenerada)
+        System.Diagnostics.Process.Start(archivo)
 
     End Sub
 
