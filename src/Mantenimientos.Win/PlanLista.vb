@@ -195,14 +195,14 @@ Public Class PlanLista
     End Sub
 
     Public Sub exportar()
-        Dim ModuleSvr As String
+        Dim archivo As String
         ' The export is written to a new name beside the empty temp file that GetTempFileName
         ' creates. The .xls ending lets Process.Start open it with the program registered for that
         ' type.
-        ModuleSvr = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
-        gvDetalle.ExportToXls(ModuleSvr)
+        archivo = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        gvDetalle.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
-        System.Diagnostics.Process.Start(ModuleSvr)
+        System.Diagnostics.Process.Start(archivo)
     End Sub
 
     Public Sub auditoria()
