@@ -130,14 +130,14 @@ Public Class Man_Responsable
 
     Sub Exportar()
 
-        Dim mayTemp As String
+        Dim archivo As String
         ' The suffix makes every export a new path ending in .xls, so an earlier file that is
         ' still open is never overwritten.
-        mayTemp = My.Computer.FileSystem.GetTempFileName.ToString & "_" & "Responsable.xls"
-        GridView2.ExportToXls(mayTemp)
+        archivo = My.Computer.FileSystem.GetTempFileName.ToString & "_" & "Responsable.xls"
+        GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows associates with .xls.
-        System.Diagnostics.Process.Start(mayTemp)
+        System.Diagnostics.Process.Start(archivo)
 
     End Sub
 
