@@ -117,12 +117,12 @@ Public Class Man_Ubicacion_Doc
         ' opens it with the spreadsheet program.
         Dim tempBase As String = My.Computer.FileSystem.GetTempFileName.ToString
         My.Computer.FileSystem.DeleteFile(tempBase)
-        Dim pempath As String = tempBase & "_Archivo_Ubicacion.xls"
-        GridView2.ExportToXls(pempath)
+        Dim archivo As String = tempBase & "_Archivo_Ubicacion.xls"
+        GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with the program Windows associates with .xls, after the alert has been
         ' shown.
-        System.Diagnostics.Process.Start(pempath)
+        System.Diagnostics.Process.Start(archivo)
     End Sub
     Public Sub Auditoria()
         If GridView2.GetFocusedRowCellValue("idubicacion") > 0 Then
