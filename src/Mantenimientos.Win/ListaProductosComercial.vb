@@ -456,14 +456,14 @@ Public Class ListaProductosComercial
 
         ' GetTempFileName creates an empty .tmp file. The export goes to that name plus
         ' "_Productos.xls", so each export leaves both files in the temp folder.
-        Dim turnName As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Productos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Productos.xls"
 
-        gvProducto.ExportToXls(turnName)
+        gvProducto.ExportToXls(archivo)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
 
         ' Opens the file with whatever program Windows associates with .xls.
-        System.Diagnostics.Process.Start(turnName)
+        System.Diagnostics.Process.Start(archivo)
 
 
     End Sub
