@@ -74,10 +74,10 @@ Public Class Plantilla_bandeja
     Public Sub exportar()
         ' The workbook is written to the temp folder and opened with whatever program handles
         ' .xls.
-        Dim x As String = My.Computer.FileSystem.GetTempFileName.ToString() & "_datos.xls"
-        gvPrincipal.ExportToXls(x)
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString() & "_datos.xls"
+        gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
-        System.Diagnostics.Process.Start(x)
+        System.Diagnostics.Process.Start(archivo)
     End Sub
     Public Sub auditoria()
         If gvPrincipal.GetFocusedRowCellValue("idauditoria") <> Nothing Then
