@@ -49,7 +49,7 @@ Public Class Man_Familia_SubGrupo_Edit
     End Sub
     Public Sub Inicio()
         Try
-            Dim YFE As Boolean
+            Dim existeImagen As Boolean
             Dim FE As FileStream
             ValidaUsuario()
             txtCategoria.EditValue = _Categoria
@@ -77,8 +77,8 @@ Public Class Man_Familia_SubGrupo_Edit
                 ' separator, so it must end in one: "C:\img\" + "7" + ".JPG" gives "C:\img\7.JPG".
                 If System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") = "" Or System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") = "\" Then
                 Else
-                    YFE = My.Computer.FileSystem.FileExists((System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") + _Id_Registro + ".JPG"))
-                    If YFE = True Then
+                    existeImagen = My.Computer.FileSystem.FileExists((System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") + _Id_Registro + ".JPG"))
+                    If existeImagen = True Then
                         FE = New FileStream((System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") + _Id_Registro + ".JPG"), FileMode.Open, FileAccess.Read)
                         Try
                             Me.peFoto.Image = Image.FromStream(FE, True, True)
@@ -195,9 +195,9 @@ Public Class Man_Familia_SubGrupo_Edit
     ''' that no file remains for this id.
     ''' </summary>
     Public Sub GrabarImagen(Valor As String)
-        Dim YFE As Boolean
-        YFE = My.Computer.FileSystem.FileExists((System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") + Valor + ".JPG"))
-        If YFE = True Then
+        Dim existeImagen As Boolean
+        existeImagen = My.Computer.FileSystem.FileExists((System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") + Valor + ".JPG"))
+        If existeImagen = True Then
             My.Computer.FileSystem.DeleteFile((System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") + Valor + ".JPG"), Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
         End If
         If IsNothing(peFoto.Image) = False Then
