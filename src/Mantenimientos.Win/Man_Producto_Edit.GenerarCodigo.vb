@@ -113,7 +113,7 @@ Partial Public Class Man_Producto_Edit
                         Me.txtCodigo.EditValue = Format(cbCategoria.GetColumnValue("secuencia_categoria"), "00") & sublinea & Secuencia_Producto.ToString("00000")
                     ElseIf TelviZo.BusinessEntities.General.CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.DULCERIA Then
                         Dim cr As Caracteristicas_BL = New Caracteristicas_BL
-                        Dim SublineaCharcteristic As String = ""
+                        Dim prefijoCodigo As String = ""
 
                         Dim itemE As Caracteristicas_BE.ItemBE = New Caracteristicas_BE.ItemBE
                         Dim dtTemporadas As DataTable = cr.traerCaracteristicaPorIdentificador("TEMPORADAS")
@@ -127,10 +127,10 @@ Partial Public Class Man_Producto_Edit
 
                         ' The brand, season and line abbreviations together form the 7-character
                         ' prefix checked below.
-                        SublineaCharcteristic = cbMarca.GetColumnValue("abreviado") & itemE.abreviado & cbLinea.GetColumnValue("abreviado")
+                        prefijoCodigo = cbMarca.GetColumnValue("abreviado") & itemE.abreviado & cbLinea.GetColumnValue("abreviado")
 
-                        Secuencia_Producto = Producto_BL.Obtener_Codigo_Top("SUBSTRING(codigo_producto,1,7)='" & TextoLiteral(SublineaCharcteristic) & "'")
-                        Me.txtCodigo.EditValue = SublineaCharcteristic & Secuencia_Producto.ToString("0000")
+                        Secuencia_Producto = Producto_BL.Obtener_Codigo_Top("SUBSTRING(codigo_producto,1,7)='" & TextoLiteral(prefijoCodigo) & "'")
+                        Me.txtCodigo.EditValue = prefijoCodigo & Secuencia_Producto.ToString("0000")
                     ElseIf TelviZo.BusinessEntities.General.CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.COMPUTACION2 Then
                         txtCodigo.EditValue = ""
 
