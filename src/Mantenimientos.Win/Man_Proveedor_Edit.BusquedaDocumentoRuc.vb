@@ -257,7 +257,7 @@ Partial Public Class Man_Proveedor_Edit
     ''' "_") gives "Jos__1". With an empty sustituirPor, those characters are dropped.
     ''' </summary>
     Function limpiarCadenaNombreFichero(ByVal cadenaTexto As String, ByVal sustituirPor As String) As String
-        Dim cadenaLampia As String
+        Dim cadenaLimpia As String
         Dim strCaracter, CaracteresExcluidos As String
         Dim longCadena, I As Integer
 
@@ -275,15 +275,15 @@ Partial Public Class Man_Proveedor_Edit
                 ' InStr returns 0 when the character is absent, and that counts as False.
                 If InStr(CaracteresExcluidos, strCaracter) Then
 
-                    cadenaLampia += strCaracter 'añadir caracter
+                    cadenaLimpia += strCaracter 'añadir caracter
                 Else
-                    cadenaLampia += sustituirPor 'añadir caracter de sustitucion
+                    cadenaLimpia += sustituirPor 'añadir caracter de sustitucion
                 End If
             Next
         End If
 
         'retornar cadena libre de caracteres no deseados
-        Return cadenaLampia
+        Return cadenaLimpia
     End Function
 
     ''' <summary>
