@@ -303,7 +303,7 @@ Partial Public Class ParteEdit
                         Dim ok As New ParteImprimir
                         ok.ShowDialog()
                         If ok.Tag = "1" Then
-                            Dim okk As New DataSet
+                            Dim dsParte As New DataSet
                             Dim dr3 As DataRow = Nothing
                             Dim ig As Integer = 0
                             Dim beProducto As New TelviZo.BusinessEntities.Producto_BE
@@ -318,13 +318,13 @@ Partial Public Class ParteEdit
                             Dim subtotal3 As Decimal
                             Dim subtotal4 As Decimal
 
-                            okk = TelviZo.BusinessLogic.Rpt_Logistica_BL.Listar_Parte()
+                            dsParte = TelviZo.BusinessLogic.Rpt_Logistica_BL.Listar_Parte()
                             ' IGV must be set for the emission year and month before any tax
                             ' figure below is computed.
                             Tasa_IGV(CDate(deFechaEmision.EditValue).Year, CDate(deFechaEmision.EditValue).Month)
                             For Each dr As DataRow In TB.Rows
 
-                                dr3 = okk.Tables(0).NewRow
+                                dr3 = dsParte.Tables(0).NewRow
                                 dr3("empresa") = ConfigurationManager.AppSettings("cabecera_reporte_empresa")
                                 dr3("ruc") = ConfigurationManager.AppSettings("ruc_empresa")
                                 dr3("movimiento") = cbMovimiento.Text
@@ -502,7 +502,7 @@ Partial Public Class ParteEdit
 
                                 End If
 
-                                okk.Tables(0).Rows.Add(dr3)
+                                dsParte.Tables(0).Rows.Add(dr3)
                             Next
                             ' After the loop dr3 still points at the last added row. The discount,
                             ' subtotals, tax, totals and signature are written on that row only,
@@ -563,7 +563,7 @@ Partial Public Class ParteEdit
                             dr3("importe_total_soles") = dr3("importe_total_soles") - subtotal5
 
                             dr3("firma") = buscarFirma()
-                            okk.Tables(0).AcceptChanges()
+                            dsParte.Tables(0).AcceptChanges()
 
 
                             Dim tbm As New DataTable
@@ -589,7 +589,7 @@ Partial Public Class ParteEdit
                                 rom.LoadLayout(doc_temp)
                                 File.Delete(doc_temp)
                                 rom.SqlConnection1.ConnectionString = TelviZo.BusinessEntities.General.Conexion()
-                                rom.DataSource = okk
+                                rom.DataSource = dsParte
                                 If vista = "N" Then
                                     rom.ShowPreview()
                                 ElseIf vista = "S" Then
@@ -615,7 +615,7 @@ Partial Public Class ParteEdit
                                 rom.LoadLayout(doc_temp)
                                 File.Delete(doc_temp)
                                 rom.SqlConnection1.ConnectionString = TelviZo.BusinessEntities.General.Conexion()
-                                rom.DataSource = okk
+                                rom.DataSource = dsParte
                                 If vista = "N" Then
                                     rom.ShowRibbonPreview()
                                 ElseIf vista = "S" Then
