@@ -115,7 +115,7 @@ Partial Public Class ParteEditMovInternos
         Dim i As Integer = 0
         Dim be_det As Kardex_BE.DetalleBE
 
-        Dim CBusage As New List(Of Kardex_BE.DetalleBE)
+        Dim detallesKardex As New List(Of Kardex_BE.DetalleBE)
 
         ' This must run before the loop. When no order is preset, it reloads TB_OC, and the loop
         ' reads TB_OC.
@@ -215,10 +215,10 @@ Partial Public Class ParteEditMovInternos
             Else
                 be_det.Cantidad_Atendida_Requerimiento = 0
             End If
-            CBusage.Add(be_det)
+            detallesKardex.Add(be_det)
         Next
 
-        BE.Detalles = CBusage
+        BE.Detalles = detallesKardex
 
         ' The status is "10" unless the approval rule below changes it.
         BE.Codigo_Estado = "10"
@@ -263,7 +263,7 @@ Partial Public Class ParteEditMovInternos
 
         Dim be_det As Compra_Orden_BE.DetalleBE
 
-        Dim CBusage As New List(Of Compra_Orden_BE.DetalleBE)
+        Dim detallesOrden As New List(Of Compra_Orden_BE.DetalleBE)
 
 
         For Each It As DataRow In TB.Rows
@@ -279,11 +279,11 @@ Partial Public Class ParteEditMovInternos
                     Else
                         be_det.Cantidad_Atendida = Format(IIf(It!Cantidad > aFilas_OC(0)!cantidad - aFilas_OC(0)!cantidad_atendida, aFilas_OC(0)!cantidad - aFilas_OC(0)!cantidad_atendida, It!Cantidad), "n4")
                     End If
-                    CBusage.Add(be_det)
+                    detallesOrden.Add(be_det)
                 End If
             End If
         Next
-        BE_OC.Detalles = CBusage
+        BE_OC.Detalles = detallesOrden
 
     End Sub
 
