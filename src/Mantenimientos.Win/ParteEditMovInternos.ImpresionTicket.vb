@@ -201,7 +201,7 @@ Partial Public Class ParteEditMovInternos
         Try
             Dim Columnas As Integer
             Dim Txt_Impresora As String
-            Dim NroIpresora As Integer
+            Dim NroImpresora As Integer
             Dim ValorAnchoPapel As String
 
             Dim CadenaTicket, Ticket, Cabecera As String
@@ -223,7 +223,7 @@ Partial Public Class ParteEditMovInternos
 
             Dim IsA4 As Boolean = (BEImpresora.Cantidad_columnas = 1)
             If IsA4 Then
-                NroIpresora = 1
+                NroImpresora = 1
             End If
 
             Dim TituloDoc As String
