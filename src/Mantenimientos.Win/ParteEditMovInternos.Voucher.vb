@@ -33,7 +33,7 @@ Partial Public Class ParteEditMovInternos
         Next
 
 
-        Dim hol As Integer = 0
+        Dim secuenciaDetalle As Integer = 0
         Dim MyLista As New List(Of Voucher_BE)
         BEVou = New Voucher_BE
         Dim lista As New List(Of Voucher_BE.DetalleBE)
@@ -80,12 +80,12 @@ Partial Public Class ParteEditMovInternos
 
             ' Sequence numbers run across the whole voucher: item 1 takes 1 (D) and 2 (H), and
             ' item 2 takes 3 and 4.
-            hol += 1
+            secuenciaDetalle += 1
 
             ''detalle consumo =DEBE
 
             Dim detalle As New Voucher_BE.DetalleBE
-            detalle.Secuencia = hol
+            detalle.Secuencia = secuenciaDetalle
             detalle.Cuenta = IIf(IsDBNull(item("cuenta_consumo")), "", (item("cuenta_consumo")))
             detalle.Codigo_producto = item("codigo_producto")
             detalle.Partida = item("partida")
@@ -130,8 +130,8 @@ Partial Public Class ParteEditMovInternos
 
 
             detalle = New Voucher_BE.DetalleBE
-            hol += 1
-            detalle.Secuencia = hol
+            secuenciaDetalle += 1
+            detalle.Secuencia = secuenciaDetalle
             detalle.Cuenta = IIf(IsDBNull(item("cuenta_costo")), "", (item("cuenta_costo")))
             detalle.Codigo_producto = item("codigo_producto")
             detalle.Partida = item("partida")
