@@ -274,7 +274,7 @@ Partial Public Class ParteEditMovInternos_BK
     ''' Checks run only under VentasKS with flag_salidaSinStock = "N".
     ''' </summary>
     Public Function validaStock() As Boolean
-        Dim OKK As Boolean = False
+        Dim superaStock As Boolean = False
 
         Select Case General.CredencialSistema
             Case General.eCredencial.VentasKS
@@ -293,7 +293,7 @@ Partial Public Class ParteEditMovInternos_BK
                                 AlertControl1.Show(Me, "Denegado", "El código " & dr("codigo_producto") & " a superado el stock disponible.", "", My.Resources.problema)
                                 ' The loop keeps going after a failure, so every short row raises
                                 ' its own alert. Boxes and bottles are checked separately.
-                                OKK = True
+                                superaStock = True
                             End If
                         Else
                         End If
@@ -304,7 +304,7 @@ Partial Public Class ParteEditMovInternos_BK
                         If botellas <> 0 Then
                             If botellas > stock_botellas Then
                                 AlertControl1.Show(Me, "Denegado", "El código " & dr("codigo") & " a superado el stock disponible.", "", My.Resources.problema)
-                                OKK = True
+                                superaStock = True
                             End If
                         Else
                         End If
@@ -320,7 +320,7 @@ Partial Public Class ParteEditMovInternos_BK
 
         End Select
 
-        Return OKK
+        Return superaStock
 
     End Function
     Sub llenaCabecera()
