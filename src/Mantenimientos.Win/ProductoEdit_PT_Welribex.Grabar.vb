@@ -342,14 +342,14 @@ Partial Public Class ProductoEdit_PT_Welribex
         ' Removes every row with the focused iditem, since adding does not prevent the same item
         ' from being added twice.
         If GridView1.GetFocusedRowCellValue("iditem") <> 0 Then
-            Dim drtManageEmpresa As DataRow
-            Dim drwsManageEmpresa() As DataRow = TBCaracteristicas.Select("iditem=" & GridView1.GetFocusedRowCellValue("iditem"))
+            Dim filaItem As DataRow
+            Dim filasItem() As DataRow = TBCaracteristicas.Select("iditem=" & GridView1.GetFocusedRowCellValue("iditem"))
 
             ' The rows are iterated from the array returned by Select, so removing them from the
             ' table does not disturb the loop.
-            For counter As Integer = 0 To drwsManageEmpresa.Length - 1
-                drtManageEmpresa = drwsManageEmpresa(counter)
-                TBCaracteristicas.Rows.Remove(drtManageEmpresa)
+            For counter As Integer = 0 To filasItem.Length - 1
+                filaItem = filasItem(counter)
+                TBCaracteristicas.Rows.Remove(filaItem)
             Next
             GridView1.RefreshData()
         End If
