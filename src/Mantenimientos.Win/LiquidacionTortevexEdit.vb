@@ -277,7 +277,7 @@ Public Class LiquidacionTortevexEdit
                     ' Exit rows hold negative quantities, so they are negated to give a positive
                     ' detail quantity. For example, -3 becomes 3.
                     cantidad = IIf(entrada_salida = "E", cantidad, cantidad * -1)
-                    detalle.Cantidad = Format(CDec(cantidad), "n4")
+                    detalle.Cantidad = Format(cantidad, "n4")
 
                     precio = 0
                     detalle.Precio_Unitario = precio
