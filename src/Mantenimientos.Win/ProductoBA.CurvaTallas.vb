@@ -18,7 +18,7 @@ Partial Public Class ProductoBA
                         'datos xa cant x talle
                         Dim index As Integer = 0
                         Dim uds_total As Decimal = 0
-                        For Each itemTalla As String In curvaText.ToString.Split("-")
+                        For Each itemTalla As String In curvaText.Split("-")
                             index += 1
                             drowEdit.Item("talla" & index) = itemTalla
                             uds_total += CDec(itemTalla)
@@ -30,7 +30,7 @@ Partial Public Class ProductoBA
                             drowEdit.Item("unds" & indice.ToString) = 0
                         Next
                         index = 0
-                        For Each itemTalla As String In curvaText.ToString.Split("-")
+                        For Each itemTalla As String In curvaText.Split("-")
                             index += 1
                             ' Each size gets units in proportion to its curve quantity, e.g. curve
                             ' 2-3-5 (sum 10) with 20 total units gives 4, 6 and 10.
