@@ -20,11 +20,11 @@ Public Class PedidosOnline
     Public Sub validaUsuario()
         Try
 
-            btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.COMPRAS_PedidosClientes, eTipoAcceso.Anadir), CInt(0), CInt(1))
-            btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.COMPRAS_PedidosClientes, eTipoAcceso.Editar), CInt(0), CInt(1))
-            btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.COMPRAS_PedidosClientes, eTipoAcceso.Exportar), CInt(0), CInt(1))
-            btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.COMPRAS_PedidosClientes, eTipoAcceso.VerAuditoria), CInt(0), CInt(1))
-            btnEliminar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.COMPRAS_PedidosClientes, eTipoAcceso.Eliminar), CInt(0), CInt(1))
+            btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.COMPRAS_PedidosClientes, eTipoAcceso.Anadir), 0, 1)
+            btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.COMPRAS_PedidosClientes, eTipoAcceso.Editar), 0, 1)
+            btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.COMPRAS_PedidosClientes, eTipoAcceso.Exportar), 0, 1)
+            btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.COMPRAS_PedidosClientes, eTipoAcceso.VerAuditoria), 0, 1)
+            btnEliminar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.COMPRAS_PedidosClientes, eTipoAcceso.Eliminar), 0, 1)
 
         Catch ex As Exception
             Me.AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
