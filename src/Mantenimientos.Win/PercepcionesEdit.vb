@@ -86,8 +86,7 @@ Public Class PercepcionesEdit
     ''' A True result stops guardar before saving; the body shown always returns False.
     ''' </summary>
     Public Function validar() As Boolean
-        Dim valido As Boolean = False
-        Return valido
+        Return False
     End Function
 
     Public Sub guardar()
