@@ -2,8 +2,7 @@ Imports System.Drawing.Imaging
 Imports System.IO
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
-' Handlers of the characteristics, image, recipe and tie-in tabs, as the sibling product screens
-' (ProductoTerminadoEdit, ProductoEdit_PT_talraDor) have them.
+' Handlers of the characteristics, image, recipe and tie-in tabs.
 Partial Public Class Man_Producto_Edit
 
     Private Sub cboCaracteristicas_Actualizado(ByVal Valor As String) Handles cboCaracteristicas.Actualizado
