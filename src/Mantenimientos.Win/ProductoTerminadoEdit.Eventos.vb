@@ -1,7 +1,6 @@
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
-' Handlers of the price tab and of the code editors, as the sibling product screens
-' (Man_Producto_Edit, ProductoEdit_PT_Welribex) have them.
+' Handlers of the price tab and of the code editors.
 Partial Public Class ProductoTerminadoEdit
 
     Private Sub btnAgregar_Click(sender As Object, e As EventArgs) Handles btnAgregar.Click
