@@ -16,7 +16,7 @@ Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
 Imports Utilitarios
 Imports Utils
-' Methods this screen calls, as its twin ProductoTerminadoEdit has them.
+' Methods this screen calls.
 Partial Public Class Producto_PT_Edit_fenmedex
 
     Public Sub generico()
@@ -213,7 +213,7 @@ Partial Public Class Producto_PT_Edit_fenmedex
 
     End Sub
 
-    ' The colours and sizes of the characteristic picked, unticked, in their grids as the twin fills its own; the children follow their ticks.
+    ' The colours and sizes of the characteristic picked, unticked, in their grids; the children follow their ticks.
     Private Sub cboColores_Actualizado(ByVal Valor As String) Handles cboColores.Actualizado
         TBColores = Items(cboColores, TBColores, gvColores)
     End Sub
