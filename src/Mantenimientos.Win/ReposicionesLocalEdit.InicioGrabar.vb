@@ -6,7 +6,7 @@ Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessEntities.General
 Imports TelviZo.BusinessLogic
 Imports Utilitarios
-' Methods this screen calls, as ReposicionesTipoEdit (the same local, fewer fields) has them, with the abbreviation added.
+' Methods this screen calls.
 Partial Public Class ReposicionesLocalEdit
 
     Sub Salir()
