@@ -1,7 +1,7 @@
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
 ' The branch edit screen's work: load the branch (Id, 0 for a new one) with its location, bank accounts,
-' users and brands, and save them through Sucursal_BL, in the manner of the other *Edit screens.
+' users and brands, and save them through Sucursal_BL.
 Partial Public Class SucursalesEdit
 
     Private Sub SucursalesEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
