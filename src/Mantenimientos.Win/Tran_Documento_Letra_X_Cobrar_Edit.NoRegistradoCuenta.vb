@@ -1,5 +1,5 @@
 Imports TelviZo.BusinessEntities
-' No_Registrado as Tran_Compensacion_Edit (the same detail grid) has it, and the change-line button.
+' No_Registrado and the change-line button.
 Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
 
     Public Sub No_Registrado(ByVal Editar As Boolean)
