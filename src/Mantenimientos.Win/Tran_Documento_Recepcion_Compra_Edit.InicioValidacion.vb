@@ -2,8 +2,7 @@ Imports System.Configuration
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessEntities.General
 Imports TelviZo.BusinessLogic
-' Inicio, Validar_Cabecera and Actualizar_Labels that this screen calls, in the manner of
-' Tran_Documento_Recepcion_Honorario_Edit (same document, other fields).
+' Inicio, Validar_Cabecera and Actualizar_Labels that this screen calls.
 Partial Public Class Tran_Documento_Recepcion_Compra_Edit
 
     Public Sub Inicio()
