@@ -7,7 +7,7 @@ Imports DevExpress.XtraReports.UI
 Imports Reportes.Win
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
-' Methods this screen calls, as Tran_Compensacion_Edit (the same detail lines; here numbered by liquidacion_item) has them, the change-line button and the income of what is returned.
+' Methods this screen calls (the detail lines, numbered by liquidacion_item), the change-line button and the income of what is returned.
 Partial Public Class Tran_Liquidacion_Edit
 
     Public Sub Actualizar_Labels()
