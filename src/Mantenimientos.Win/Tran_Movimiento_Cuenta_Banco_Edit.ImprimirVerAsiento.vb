@@ -1,8 +1,8 @@
 Imports System.Configuration
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
-' The print, view-entry and change-line buttons of this screen, as Tran_Compensacion_Edit has
-' the first two; the ledger is the income or expense book of this movement.
+' The print, view-entry and change-line buttons of this screen; the ledger is the income or
+' expense book of this movement.
 Partial Public Class Tran_Movimiento_Cuenta_Banco_Edit
 
     Public Sub Imprimir()
