@@ -10,15 +10,15 @@ Partial Public Class ReposicionesTransferenciasTelas
             ' A value of zero or less means no request is selected.
             If GridView1.GetFocusedRowCellValue("idreposicion") > 0 Then
 
-                Dim tmp As String = String.Empty
+                Dim yaReatendido As String = String.Empty
                 ' A row whose idreposicion_origen equals the focused id means this request was
                 ' already re-served; finding one blocks a second re-serve.
                 Dim fila() As DataRow = TB.Select("idreposicion_origen = " & GridView1.GetFocusedRowCellValue("idreposicion"))
                 If fila.Count > 0 Then
-                    tmp = "1"
+                    yaReatendido = "1"
                 End If
 
-                If tmp = String.Empty Then
+                If yaReatendido = String.Empty Then
 
                     If GridView1.GetFocusedRowCellValue("codigo_estado") = "01" Then
 
@@ -27,7 +27,7 @@ Partial Public Class ReposicionesTransferenciasTelas
                         If GridView1.GetFocusedRowCellValue("cantidad_despachada") = 0 And GridView1.GetFocusedRowCellValue("codigo_estado") = "01" Then
 
                             Dim Cantidad As Decimal = 0
-                            Dim cantidadAlmacen As Decimal = 0
+                            Dim idReposicionNueva As Decimal = 0
                             Dim ReposicionesCabe As ReposicionesCabecera_BE
                             ReposicionesCabe = Reposiciones_BL.traerReposicionesCabeceraPorID(idreposicion)
 
@@ -47,7 +47,7 @@ Partial Public Class ReposicionesTransferenciasTelas
                             ' The value returned by Nuevo_Cabecera becomes the IdReposicion of
                             ' every copied item, so the header must be saved before the details
                             ' are built.
-                            cantidadAlmacen = Reposiciones_BL.Nuevo_Cabecera(ReposicionesCabe)
+                            idReposicionNueva = Reposiciones_BL.Nuevo_Cabecera(ReposicionesCabe)
 
 
                             '*****Detalle
@@ -62,7 +62,7 @@ Partial Public Class ReposicionesTransferenciasTelas
                                 ' dispatched gives 6.
                                 Cantidad = row.Item("cantidad") - row.Item("cantidad_despachada")
 
-                                ReposicionesDeta.IdReposicion = CInt(cantidadAlmacen)
+                                ReposicionesDeta.IdReposicion = CInt(idReposicionNueva)
                                 ReposicionesDeta.Cantidad = Cantidad
                                 ReposicionesDeta.Cantidad_Asignada = Cantidad
                                 ReposicionesDeta.Codigo_Producto = row.Item("codigo_producto")
@@ -70,7 +70,7 @@ Partial Public Class ReposicionesTransferenciasTelas
                                 list.Add(ReposicionesDeta)
                             Next
 
-                            cantidadAlmacen = Reposiciones_BL.Nuevo_Detalle(list)
+                            idReposicionNueva = Reposiciones_BL.Nuevo_Detalle(list)
                             ' Refreshing lets the new request and its origin link show in the
                             ' list.
                             Actualizar()
