@@ -60,7 +60,7 @@ Partial Public Class ReposicionesTransferenciasSuministros
                             If GridView1.GetFocusedRowCellValue("cantidad_solicitada") = GridView1.GetFocusedRowCellValue("cantidad_despachada") Then
                                 AlertControl1.Show(Me, "Denegado", "La transferencia fue atendida totalmente.", My.Resources.problema)
                             Else
-                                Dim cantidad_resultado As Decimal = 0
+                                Dim idReposicionNueva As Decimal = 0
                                 ' The original header is reloaded and reused as a template. New
                                 ' user, machine and dates, Secuencia plus one and state "01" turn
                                 ' it into a new open transfer.
@@ -69,16 +69,16 @@ Partial Public Class ReposicionesTransferenciasSuministros
                                 Cabecera.Usuario_Maquina = Definiciones.Maquina()
                                 Cabecera.Fecha_Creacion = Now
                                 Cabecera.Fecha_Emision = Now
-                                Dim x = Varios_BL.sysParametroNet("REQUERIMIENTO TELAS - FECHA VENCIMIENTO")
+                                Dim diasVencimiento = Varios_BL.sysParametroNet("REQUERIMIENTO TELAS - FECHA VENCIMIENTO")
                                 ' Due date is today plus the configured number of days, e.g. a
                                 ' parameter of 7 gives a date one week from now.
-                                Cabecera.Fecha_Vence = Now.AddDays(x)
+                                Cabecera.Fecha_Vence = Now.AddDays(diasVencimiento)
                                 Cabecera.Secuencia += 1
                                 Cabecera.Codigo_Estado = "01"
                                 ' Nuevo_Cabecera returns the id of the new header. That id is kept
-                                ' in cantidad_resultado and becomes IdReposicion of every detail
+                                ' in idReposicionNueva and becomes IdReposicion of every detail
                                 ' line below.
-                                cantidad_resultado = Reposiciones_BL.Nuevo_Cabecera(Cabecera)
+                                idReposicionNueva = Reposiciones_BL.Nuevo_Cabecera(Cabecera)
                                 Dim ListaDetalle As New List(Of ReposicionesDetalle_BE)
                                 Dim tabla = Reposiciones_BL.Listar_Todos_Detalle(id_docuVale)
                                 For Each fila As DataRow In tabla.Rows
@@ -87,7 +87,7 @@ Partial Public Class ReposicionesTransferenciasSuministros
                                     ' cantidad_despachada 60 give 40. A line already fully
                                     ' dispatched gives 0 and is still added.
                                     cantSolcitada = fila("cantidad") - fila("cantidad_despachada")
-                                    Detalle.IdReposicion = cantidad_resultado
+                                    Detalle.IdReposicion = idReposicionNueva
                                     Detalle.Cantidad = cantSolcitada
                                     Detalle.Cantidad_Asignada = cantSolcitada
                                     Detalle.Codigo_Producto = fila("codigo_producto")
@@ -97,7 +97,7 @@ Partial Public Class ReposicionesTransferenciasSuministros
                                 ' Actualizar reloads the grid so that TB includes the new
                                 ' follow-up row. That row is what makes the duplicate check above
                                 ' refuse a second request.
-                                cantidad_resultado = Reposiciones_BL.Nuevo_Detalle(ListaDetalle)
+                                idReposicionNueva = Reposiciones_BL.Nuevo_Detalle(ListaDetalle)
                                 Actualizar()
                             End If
                         End If
@@ -171,7 +171,7 @@ Partial Public Class ReposicionesTransferenciasSuministros
                                     If GridView1.GetFocusedRowCellValue("cantidad_solicitada") = GridView1.GetFocusedRowCellValue("cantidad_despachada") Then
                                         AlertControl1.Show(Me, "Denegado", "La transferencia fue atendida totalmente.", My.Resources.problema)
                                     Else
-                                        Dim cantidad_resultado As Decimal = 0
+                                        Dim idReposicionNueva As Decimal = 0
                                         Dim Cabecera = Reposiciones_BL.traerReposicionesCabeceraPorID(id_docuVale)
                                         Cabecera.Usuario_Creacion = System.Configuration.ConfigurationManager.AppSettings("usuario_id")
                                         Cabecera.Usuario_Maquina = Definiciones.Maquina()
@@ -180,18 +180,18 @@ Partial Public Class ReposicionesTransferenciasSuministros
                                         ' IdTipo 5 and state "23" instead of "01" are what set
                                         ' this copy apart from a follow-up transfer.
                                         Cabecera.IdTipo = 5
-                                        Dim x = Varios_BL.sysParametroNet("REQUERIMIENTO TELAS - FECHA VENCIMIENTO")
-                                        Cabecera.Fecha_Vence = Now.AddDays(x)
+                                        Dim diasVencimiento = Varios_BL.sysParametroNet("REQUERIMIENTO TELAS - FECHA VENCIMIENTO")
+                                        Cabecera.Fecha_Vence = Now.AddDays(diasVencimiento)
                                         Cabecera.Secuencia += 1
                                         Cabecera.Codigo_Estado = "23"
-                                        cantidad_resultado = Reposiciones_BL.Nuevo_Cabecera(Cabecera)
+                                        idReposicionNueva = Reposiciones_BL.Nuevo_Cabecera(Cabecera)
                                         Dim ListaDetalle As New List(Of ReposicionesDetalle_BE)
                                         Dim tabla = Reposiciones_BL.Listar_Todos_Detalle(id_docuVale)
                                         For Each fila As DataRow In tabla.Rows
                                             Dim Detalle As New ReposicionesDetalle_BE
                                             cantSolcitada = fila("cantidad") - fila("cantidad_despachada")
 
-                                            Detalle.IdReposicion = cantidad_resultado
+                                            Detalle.IdReposicion = idReposicionNueva
                                             ' Every detail line gets the same quantity typed in
                                             ' the return dialog, whatever the product.
                                             Detalle.Cantidad = formu.CantDevolver
@@ -206,7 +206,7 @@ Partial Public Class ReposicionesTransferenciasSuministros
                                         ' Kardex_BL.Nuevo then saves, so it has to run first. The
                                         ' new return header id becomes idreposicion_origen of the
                                         ' ledger entry.
-                                        Grabar_Parte(cantidad_resultado, formu.CantDevolver, tabla)
+                                        Grabar_Parte(idReposicionNueva, formu.CantDevolver, tabla)
                                         Dim res = Kardex_BL.Nuevo(BE, Nothing, Nothing, Nothing, Nothing)
                                         Actualizar()
                                     End If
@@ -378,7 +378,7 @@ Partial Public Class ReposicionesTransferenciasSuministros
                         ' The copy then carries the full quantity of each line.
                         If GridView1.GetFocusedRowCellValue("cantidad_despachada") = 0 And GridView1.GetFocusedRowCellValue("codigo_estado") = "01" Then
                             Dim cantSolcitada As Decimal = 0
-                            Dim cantidad_resultado As Decimal = 0
+                            Dim idReposicionNueva As Decimal = 0
 
 
                             Dim Cabecera = Reposiciones_BL.traerReposicionesCabeceraPorID(id_docuVale)
@@ -386,24 +386,24 @@ Partial Public Class ReposicionesTransferenciasSuministros
                             Cabecera.Usuario_Maquina = Definiciones.Maquina()
                             Cabecera.Fecha_Creacion = Now
                             Cabecera.Fecha_Emision = Now
-                            Dim x = Varios_BL.sysParametroNet("REQUERIMIENTO TELAS - FECHA VENCIMIENTO")
-                            Cabecera.Fecha_Vence = Now.AddDays(x)
+                            Dim diasVencimiento = Varios_BL.sysParametroNet("REQUERIMIENTO TELAS - FECHA VENCIMIENTO")
+                            Cabecera.Fecha_Vence = Now.AddDays(diasVencimiento)
                             Cabecera.Secuencia += 1
                             Cabecera.Codigo_Estado = "01"
-                            cantidad_resultado = Reposiciones_BL.Nuevo_Cabecera(Cabecera)
+                            idReposicionNueva = Reposiciones_BL.Nuevo_Cabecera(Cabecera)
                             Dim ListaDetalle As New List(Of ReposicionesDetalle_BE)
                             Dim tabla = Reposiciones_BL.Listar_Todos_Detalle(id_docuVale)
                             For Each fila As DataRow In tabla.Rows
                                 Dim Detalle As New ReposicionesDetalle_BE
                                 cantSolcitada = fila("cantidad") - fila("cantidad_despachada")
-                                Detalle.IdReposicion = cantidad_resultado
+                                Detalle.IdReposicion = idReposicionNueva
                                 Detalle.Cantidad = cantSolcitada
                                 Detalle.Cantidad_Asignada = cantSolcitada
                                 Detalle.Codigo_Producto = fila("codigo_producto")
                                 Detalle.IdItem = "1"
                                 ListaDetalle.Add(Detalle)
                             Next
-                            cantidad_resultado = Reposiciones_BL.Nuevo_Detalle(ListaDetalle)
+                            idReposicionNueva = Reposiciones_BL.Nuevo_Detalle(ListaDetalle)
                             Actualizar()
 
                         Else
