@@ -375,11 +375,11 @@ Partial Public Class ReposicionesTransferenciasSuministros
     Public Sub validaUsuario()
         ' The buttons that can change data (Anular, Exportar, Cerrar) are shown only when access
         ' 6155 grants the matching permission.
-        btnAnular.Visibility = IIf(UsuarioBL.EsAccesible(6155, Definiciones.eTipoAcceso.Anular), BarItemVisibility.Always, BarItemVisibility.Never)
-        btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(6155, Definiciones.eTipoAcceso.Exportar), BarItemVisibility.Always, BarItemVisibility.Never)
+        btnAnular.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Transferencias_inventarios, Definiciones.eTipoAcceso.Anular), BarItemVisibility.Always, BarItemVisibility.Never)
+        btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Transferencias_inventarios, Definiciones.eTipoAcceso.Exportar), BarItemVisibility.Always, BarItemVisibility.Never)
         btnAuditoria.Visibility = BarItemVisibility.Always
         btnEdicionRapida.Visibility = BarItemVisibility.Always
-        btnCerrar.Visibility = IIf(UsuarioBL.EsAccesible(6155, Definiciones.eTipoAcceso.Grabar_Update), BarItemVisibility.Always, BarItemVisibility.Never)
+        btnCerrar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Transferencias_inventarios, Definiciones.eTipoAcceso.Grabar_Update), BarItemVisibility.Always, BarItemVisibility.Never)
 
     End Sub
 
