@@ -8,7 +8,7 @@ Public Class Separaciones
 
     Sub validar_usuario()
         'ACCECO A SEPARACIONES PARA EDITAR LAS DEL ADMINISTRADOR
-        btnEditarMater.Visibility = IIf(UsuarioBL.EsAccesible(5057, 37), 0, 1)
+        btnEditarMater.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.separaciones_inventarios, 37), 0, 1)
     End Sub
 
     Private Sub btnNuevo_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNuevo.ItemClick
