@@ -37,7 +37,7 @@ Partial Public Class ProductoTerminadoPlumasEdit
             If _Id_Registro = "" Then
                 Secuencia_Producto = 0
 
-                If General.CredencialSistema = 151 Then
+                If General.CredencialSistema = General.eCredencial.Plumas Then
                     Dim filasCategoria As DataRow() = TB_Categoria.Select("idcategoria = " & cbCategoria.EditValue)
                     Dim filasLinea As DataRow() = TB_Linea.Select("idlinea='" & cbLinea.EditValue & "'")
                     Dim filasSubLinea As DataRow() = TB_SubLinea.Select("idsublinea='" & cbSubLinea.EditValue & "'")
