@@ -532,7 +532,7 @@ Public Class ProductosInvetarios
 
         ' Module 28 replaces stock_fecha with the current kardex stock of Idalmacen before
         ' binding. A product with no kardex row keeps the value from the product list.
-        If IdModulo = 28 Then
+        If IdModulo = TelviZo.BusinessEntities.General.eModulo.Inventarios Then
             recalcular_stock()
         End If
 
