@@ -303,7 +303,7 @@ Partial Public Class ProductosOC
 
         Dim hayproductosIngresados As Boolean = False
         Dim idalmacen As Integer = 0
-        If IdModulo = 5008 And formu.Tag = "1" Then
+        If IdModulo = General.eModulo.Inventarios_Externo And formu.Tag = "1" Then
             For Each row In TBDet.Rows
                 ' Every row with a quantity to receive is marked ok before the warehouse entry is
                 ' generated.

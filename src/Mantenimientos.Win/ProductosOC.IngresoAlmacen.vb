@@ -39,8 +39,8 @@ Partial Public Class ProductosOC
             BE = New Kardex_BE
             Dim frm As New DetalleIngresoOC
             frm.Idalmacen = IdAlmacen
-            If Me.IdModulo = 5008 Then
-                frm.idmodulo = 5008
+            If Me.IdModulo = General.eModulo.Inventarios_Externo Then
+                frm.idmodulo = General.eModulo.Inventarios_Externo
             End If
             frm.ShowDialog()
 
@@ -367,7 +367,7 @@ Partial Public Class ProductosOC
                             If pregunta.Respuesta Then
                                 ' Module 5008 opens the internal-movement editor and other modules
                                 ' open the standard one.
-                                If Me.IdModulo = 5008 Then
+                                If Me.IdModulo = General.eModulo.Inventarios_Externo Then
 
                                     Dim frm_ As New ParteEditMovInternos
                                     frm_.IdRegistro = IdRegistro
