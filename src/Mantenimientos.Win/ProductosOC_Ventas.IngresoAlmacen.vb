@@ -94,7 +94,7 @@ Partial Public Class ProductosOC_Ventas
                         BE.Numero_Serie = 1
                         ' Credential 111 changes the document code, the quantity and price
                         ' calculation, and adds the container items further down.
-                        If General.CredencialSistema = 111 Then
+                        If General.CredencialSistema = General.eCredencial.Talratro Then
                             BE.Codigo_Documento = "040"
                         Else
                             BE.Codigo_Documento = "007"
@@ -143,7 +143,7 @@ Partial Public Class ProductosOC_Ventas
                             Dim CostoMovAlmacen As Decimal = 0
                             Dim PrecioUnitario As Decimal = 0
 
-                            If General.CredencialSistema = 111 Then
+                            If General.CredencialSistema = General.eCredencial.Talratro Then
                                 TBPresentaciones = Unidad_Medida_BL.ListaDetalles(fild.Item("codigo_unimed"))
                                 If TBPresentaciones.Rows.Count > 0 Then
                                     For Each Fila4 As DataRow In TBPresentaciones.Rows
@@ -234,7 +234,7 @@ Partial Public Class ProductosOC_Ventas
                             End If
 
                             lda.Add(bea)
-                            If General.CredencialSistema = 111 Then
+                            If General.CredencialSistema = General.eCredencial.Talratro Then
 
                                 Dim be_de2 As Kardex_BE.DetalleBE = New Kardex_BE.DetalleBE
                                 Dim BE_P As Producto_BE = New Producto_BE
