@@ -174,7 +174,7 @@ Public Class ProductosVendidos
             ' Module 30 with ruta_xls set writes into that folder; the setting is joined with no
             ' separator, so it must end with one. The timestamp has one-second resolution, so two
             ' exports in the same second get the same name.
-            If idmodulo = 30 And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
+            If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
                 rutaArchivoXLS = "ProductosVendidos_Resumen_" + DateTime.Now.ToString("yyyyMMddHHmmss") + ".xls"
                 GridView2.ExportToXls(ConfigurationManager.AppSettings("ruta_xls") + rutaArchivoXLS)
                 AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", rutaArchivoXLS), "OK", My.Resources.ok)
@@ -189,7 +189,7 @@ Public Class ProductosVendidos
                 Process.Start(rutaArchivoXLS)
             End If
         ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
-            If idmodulo = 30 And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
+            If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
                 rutaArchivoXLS2 = "ProductosVendidos_Detallado_" + DateTime.Now.ToString("yyyyMMddHHmmss") + ".xls"
                 GridView1.ExportToXls(ConfigurationManager.AppSettings("ruta_xls") + rutaArchivoXLS2)
                 AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", rutaArchivoXLS2), "OK", My.Resources.ok)
