@@ -87,7 +87,7 @@ Public Class RankingProductosComercial
         Try
             Select Case Idmodulo
 
-                Case 29
+                Case General.eModulo.Distribucion
 
                 Case Else
 
@@ -115,7 +115,7 @@ Public Class RankingProductosComercial
 
         ' Module 30 hides Corporativo because its company, warehouse and branch come from
         ' configuration.
-        If Idmodulo = 30 Then
+        If Idmodulo = General.eModulo.POS_Online Then
             chkCorporativo.Visible = False
         Else
             chkCorporativo.Visible = True
@@ -194,12 +194,12 @@ Public Class RankingProductosComercial
         Try
             ' Module 30 always uses the configured company. Otherwise a checked Corporativo box
             ' passes 0 instead of the configured company.
-            idempresa = IIf(Idmodulo = 30, ConfigurationManager.AppSettings.Item("idempresa"), IIf(CBool(chkCorporativo.EditValue), 0, ConfigurationManager.AppSettings.Item("idempresa")))
+            idempresa = IIf(Idmodulo = General.eModulo.POS_Online, ConfigurationManager.AppSettings.Item("idempresa"), IIf(CBool(chkCorporativo.EditValue), 0, ConfigurationManager.AppSettings.Item("idempresa")))
             ' Warehouse and branch are filtered by configuration only in module 30. Every other
             ' module passes 0.
-            idalmacen = IIf(Idmodulo = 30, ConfigurationManager.AppSettings.Item("idalmacen"), 0)
+            idalmacen = IIf(Idmodulo = General.eModulo.POS_Online, ConfigurationManager.AppSettings.Item("idalmacen"), 0)
             idsucursal = 0
-            If (Idmodulo = 30) Then
+            If (Idmodulo = General.eModulo.POS_Online) Then
                 idsucursal = ConfigurationManager.AppSettings.Item("idsucursal")
             End If
             cate = CStr(cboCategorias.EditValue)
@@ -319,7 +319,7 @@ Public Class RankingProductosComercial
 
     Sub Exportar()
         Dim excel_nombre As String
-        If Idmodulo = 30 And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings.Item("ruta_xls")) Then
+        If Idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings.Item("ruta_xls")) Then
             excel_nombre = "Ranking_Ventas_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xls"
             ' ruta_xls is joined to the file name with no separator, so it must end in one.
             Me.GridView1.ExportToXls(ConfigurationManager.AppSettings.Item("ruta_xls") + excel_nombre)
