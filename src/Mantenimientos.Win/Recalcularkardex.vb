@@ -119,7 +119,7 @@ Public Class Recalcularkardex
             TBAlmacenes = Almacen_BL.Lista_CB_Externo(False, "", 0)
             cbAlmacen.Properties.DataSource = TBAlmacenes
             ' Only module 30 preselects a warehouse. Other callers start on all warehouses.
-            If Idmodulo = 30 Then
+            If Idmodulo = TelviZo.BusinessEntities.General.eModulo.POS_Online Then
                 almacenPorDefecto()
             End If
         Catch ex As Exception
