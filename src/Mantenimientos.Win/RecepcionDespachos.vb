@@ -100,7 +100,7 @@ Public Class RecepcionDespachos
             deFechaInicio.EditValue = New DateTime(Now.Year, Now.Month, 1)
             deFechaFin.EditValue = Now()
 
-            If Idmodulo = 5008 Then
+            If Idmodulo = General.eModulo.Inventarios_Externo Then
                 ' Module 5008 has no date filter, so the range is set wide enough to cover any
                 ' document and the editors are hidden.
                 deFechaInicio.EditValue = New DateTime(1900, 1, 1)
@@ -147,7 +147,7 @@ Public Class RecepcionDespachos
         End Try
     End Sub
     Public Sub visor()
-        If Idmodulo = 30 Then
+        If Idmodulo = General.eModulo.POS_Online Then
             ' Height / 2 gives a Double, which is converted with banker's rounding, e.g. 519 / 2 =
             ' 259.5 becomes 260.
             SplitContainerControl1.Panel1.Height = SplitContainerControl1.Height / 2
@@ -231,13 +231,13 @@ Public Class RecepcionDespachos
                 filtro = "a.codigo_documento='007' and a.codigo_estado='09'"
             End If
 
-            If Idmodulo = 28 Then
+            If Idmodulo = General.eModulo.Inventarios Then
                 ' The destination warehouse ids are written into the SQL text: module 28 excludes
                 ' these ids, and module 5008 below shows only its own.
                 filtro = filtro & " and a.idalmacen_destino NOT IN ( 18, 18, 116, 196, 367 ) "
             End If
 
-            If Idmodulo = 5008 Then
+            If Idmodulo = General.eModulo.Inventarios_Externo Then
                 filtro = filtro & " and a.idalmacen_destino IN ( 559, 560, 561, 744 ) "
             End If
 
@@ -271,7 +271,7 @@ Public Class RecepcionDespachos
         Dim sFile As String
         ' The path is concatenated as is, so ruta_xls must end with a directory separator. The
         ' file name carries a yyyyMMddHHmmss timestamp, so repeated exports do not collide.
-        If Idmodulo = 30 And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
+        If Idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
             Dim sFile_Excel As String = "Partes_Entrada_" & Date.Now.ToString("yyyyMMddHHmmss") & ".xls"
             gvDocumentos.ExportToXls(System.Configuration.ConfigurationManager.AppSettings("ruta_xls") & sFile_Excel)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", sFile_Excel), "OK", My.Resources.ok)
@@ -439,7 +439,7 @@ Public Class RecepcionDespachos
 
             ' Modules 30 and 5008 keep the details in the TBDet field, which the 5008 receive
             ' copies. Other modules load them into a local table and leave the field untouched.
-            If Idmodulo = 30 Or Idmodulo = 5008 Then
+            If Idmodulo = General.eModulo.POS_Online Or Idmodulo = General.eModulo.Inventarios_Externo Then
                 TBDet = Kardex_BL.Listar_Todos_Detalles(gvDocumentos.GetFocusedRowCellValue("idkardex"), cbAlmacen.EditValue)
                 GridControl3.DataSource = TBDet
                 GridView3.BestFitColumns()
@@ -463,21 +463,21 @@ Public Class RecepcionDespachos
             ' shown. Module 30 leaves btnRecepcionar as designed.
             Select Case Idmodulo
 
-                Case 30
+                Case General.eModulo.POS_Online
 
                     btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RecepcionDespachos, eTipoAcceso.Activar), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnAnular.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RecepcionDespachos, eTipoAcceso.Anular), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RecepcionDespachos, eTipoAcceso.Imprimir), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RecepcionDespachos, eTipoAcceso.VerAuditoria), BarItemVisibility.Always, BarItemVisibility.Never)
 
-                Case 28
+                Case General.eModulo.Inventarios
                     btnRecepcionar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RecepcionDespachos, eTipoAcceso.Eliminar), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RecepcionDespachos, eTipoAcceso.Activar), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnAnular.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RecepcionDespachos, eTipoAcceso.Anular), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RecepcionDespachos, eTipoAcceso.Imprimir), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.RecepcionDespachos, eTipoAcceso.VerAuditoria), BarItemVisibility.Always, BarItemVisibility.Never)
 
-                Case 5008
+                Case General.eModulo.Inventarios_Externo
                     btnRecepcionar.Visibility = BarItemVisibility.Always
                     btnEditar.Visibility = BarItemVisibility.Never
                     btnAnular.Visibility = BarItemVisibility.Never
@@ -490,12 +490,12 @@ Public Class RecepcionDespachos
         End Try
     End Sub
     Private Sub btnRecepcionar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionar.ItemClick
-        If Idmodulo = 5008 Then
+        If Idmodulo = General.eModulo.Inventarios_Externo Then
             Dim frm = New TipoDespachoExterno
             frm.Flag_total = "N"
             frm.Flag_picking = "N"
             frm.Formulario = Me
-            frm.Idmodulo = 5008
+            frm.Idmodulo = General.eModulo.Inventarios_Externo
             frm.ShowDialog()
 
             ' The dialog sets one of the flags to "S" on confirmation. If both are still "N", it
@@ -641,7 +641,7 @@ Public Class RecepcionDespachos
                             Else
                                 AlertControl1.Show(Me, "Éxito", "Se recepción el despacho.", "", My.Resources.accept)
                                 Actualizar()
-                                If Idmodulo <> 5008 Then
+                                If Idmodulo <> General.eModulo.Inventarios_Externo Then
                                     Dim BEKardex = New Kardex_BE()
                                     Dim DEKardex = New Kardex_BE()
                                     BEKardex = Kardex_BL.Obtener_Cabecera(idKardexIngreso)
