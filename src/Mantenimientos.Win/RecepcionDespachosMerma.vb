@@ -129,7 +129,7 @@ Public Class RecepcionDespachosMerma
             ' Module 5008 hides the filters and uses a 1900 to 2500 range so every pending
             ' dispatch is listed. The warehouse combo is hidden but keeps its first item, which
             ' Actualizar still sends.
-            If Idmodulo = 5008 Then
+            If Idmodulo = General.eModulo.Inventarios_Externo Then
                 deFechaInicio.EditValue = New Date(1900, 1, 1)
                 deFechaFin.EditValue = New Date(2500, 12, 31)
                 deFechaInicio.Visible = False
@@ -173,7 +173,7 @@ Public Class RecepcionDespachosMerma
     Dim tipoCambio As Decimal
 
     Public Sub visor()
-        If Idmodulo = 30 Then
+        If Idmodulo = General.eModulo.POS_Online Then
             SplitContainerControl1.Panel1.Height = CInt(SplitContainerControl1.Height / 2)
             SplitContainerControl1.Panel2.Height = CInt(SplitContainerControl1.Height / 2)
         Else
@@ -258,7 +258,7 @@ Public Class RecepcionDespachosMerma
             End If
 
             ' Module 5008 adds a fixed set of destination warehouses on top of the base filter.
-            If Idmodulo = 5008 Then
+            If Idmodulo = General.eModulo.Inventarios_Externo Then
                 filtro += " and a.idalmacen_destino IN ( 559, 560, 561 ) "
             End If
 
@@ -290,7 +290,7 @@ Public Class RecepcionDespachosMerma
     Sub Exportar()
         ' The file name is appended directly to ruta_xls, so the setting must end with a path
         ' separator. The yyyyMMddHHmmss stamp keeps exports made in different seconds apart.
-        If Idmodulo = 30 And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
+        If Idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
             Dim nombre As String = "Partes_Entrada_" & System.DateTime.Now.ToString("yyyyMMddHHmmss") & ".xls"
             gvDocumentos.ExportToXls(ConfigurationManager.AppSettings("ruta_xls") & nombre)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", nombre), "OK", My.Resources.ok)
@@ -465,7 +465,7 @@ Public Class RecepcionDespachosMerma
             ' Modules 30 and 5008 keep the lines in TBDet, which reception by picking copies.
             ' Other modules load into a local table, so TBDet keeps its previous contents. Lines
             ' are read for the combo's warehouse.
-            If Idmodulo = 30 Or Idmodulo = 5008 Then
+            If Idmodulo = General.eModulo.POS_Online Or Idmodulo = General.eModulo.Inventarios_Externo Then
                 TBDet = Kardex_BL.Listar_Todos_Detalles(CInt(gvDocumentos.GetFocusedRowCellValue("idkardex")), CInt(cbAlmacen.EditValue))
                 GridControl3.DataSource = TBDet
                 GridView3.BestFitColumns()
@@ -487,14 +487,14 @@ Public Class RecepcionDespachosMerma
     Sub validaUsuario()
         Try
             Select Case Idmodulo
-                Case 30
+                Case General.eModulo.POS_Online
                     'Parte Entrada
                     btnEditar.Visibility = CType(IIf(UsuarioBL.EsAccesible(General.ePrograma.PE_AP, Definiciones.eTipoAcceso.Editar), 0, 1), DevExpress.XtraBars.BarItemVisibility)
                     btnAnular.Visibility = CType(IIf(UsuarioBL.EsAccesible(General.ePrograma.PE_AP, Definiciones.eTipoAcceso.Anular), 0, 1), DevExpress.XtraBars.BarItemVisibility)
                     btnExportar.Visibility = CType(IIf(UsuarioBL.EsAccesible(General.ePrograma.PE_AP, Definiciones.eTipoAcceso.Exportar), 0, 1), DevExpress.XtraBars.BarItemVisibility)
                     btnAuditoria.Visibility = CType(IIf(UsuarioBL.EsAccesible(General.ePrograma.PE_AP, Definiciones.eTipoAcceso.Auditoria), 0, 1), DevExpress.XtraBars.BarItemVisibility)
 
-                Case 28
+                Case General.eModulo.Inventarios
                     'Recepcion de Despachos
                     btnRecepcionar.Visibility = CType(IIf(UsuarioBL.EsAccesible(General.ePrograma.PE_AP, Definiciones.eTipoAcceso.Recepcionar), 0, 1), DevExpress.XtraBars.BarItemVisibility)
                     btnEditar.Visibility = CType(IIf(UsuarioBL.EsAccesible(General.ePrograma.PE_AP, Definiciones.eTipoAcceso.Editar), 0, 1), DevExpress.XtraBars.BarItemVisibility)
@@ -503,7 +503,7 @@ Public Class RecepcionDespachosMerma
                     btnAuditoria.Visibility = CType(IIf(UsuarioBL.EsAccesible(General.ePrograma.PE_AP, Definiciones.eTipoAcceso.Auditoria), 0, 1), DevExpress.XtraBars.BarItemVisibility)
 
                 ' Module 5008 shows only reception and export, without an access check.
-                Case 5008
+                Case General.eModulo.Inventarios_Externo
                     btnRecepcionar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
                     btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                     btnAnular.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
@@ -525,12 +525,12 @@ Public Class RecepcionDespachosMerma
     Private Sub btnRecepcionar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecepcionar.ItemClick
         ' Module 5008 receives through the picking form, by total or by picking as chosen in the
         ' dialog. Other modules use recepcionar.
-        If Idmodulo = 5008 Then
+        If Idmodulo = General.eModulo.Inventarios_Externo Then
             Dim f As New TipoDespachoExterno
             f.Flag_total = "N"
             f.Flag_picking = "N"
             f.Formulario = Me
-            f.Idmodulo = 5008
+            f.Idmodulo = General.eModulo.Inventarios_Externo
             f.ShowDialog()
 
             ' Both flags are preset to "N" before the dialog. If it closes without a choice they
@@ -669,7 +669,7 @@ Public Class RecepcionDespachosMerma
 
                             ' Outside module 5008 the user is offered the new entry. Its number is
                             ' padded to six digits, e.g. 4521 shows as 004521.
-                            If Idmodulo <> 5008 Then
+                            If Idmodulo <> General.eModulo.Inventarios_Externo Then
                                 'revision de documentos relacionados
                                 Dim BEKardexOrigen As New Kardex_BE
                                 Dim DEKardexDestino As New Kardex_BE
