@@ -46,7 +46,7 @@ Public Class RercordClientes
             msj_error = ""
             TB = Documento_Transaccion_BL.recordPorClientesPorFechas(cboVendedor.Codigo, deDesde.EditValue, deHasta.EditValue)
             ' The extra columns and the box split exist only for this credential.
-            If General.CredencialSistema = 111 Then
+            If General.CredencialSistema = General.eCredencial.Talratro Then
                 TB.Columns.Add("contado_cajas", GetType(Integer))
                 TB.Columns.Add("contado_botellas", GetType(Integer))
                 TB.Columns.Add("credito_cajas", GetType(Integer))
