@@ -322,7 +322,7 @@ Partial Public Class SolicitudProducto
                 colCars.Visible = False
                 colCars.Caption = "Codigo Alterno"
                 colCodigoCompra.Visible = False
-            Case 140
+            Case eCredencial.Syrator_Inventarios_Obras
                 colCars.Visible = False
                 colCars.Caption = "Codigo Alterno"
                 colCodigoCompra.Visible = False
