@@ -13,7 +13,7 @@ Partial Public Class Solicitudes
             ' program. Any other Idmodulo leaves every button's visibility as it was.
             Select Case Idmodulo
 
-                Case 22
+                Case General.eModulo.Compras
                     ' Each IIf yields 0 or 1 as a DevExpress BarItemVisibility: 0 is Always and 1
                     ' is Never, so a granted right shows the button and a missing one hides it.
                     btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Compras, eTipoAcceso.Nuevo), 0, 1)
@@ -26,7 +26,7 @@ Partial Public Class Solicitudes
                     btnAtenderSC.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Compras, eTipoAcceso.Atender), 0, 1)
                     btnClonar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Compras, eTipoAcceso.Clonación), 0, 1)
 
-                Case 28
+                Case General.eModulo.Inventarios
                     btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Almacen, eTipoAcceso.Nuevo), 0, 1)
                     btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Almacen, eTipoAcceso.Editar), 0, 1)
                     btnAnular.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Almacen, eTipoAcceso.Anular), 0, 1)
