@@ -157,7 +157,7 @@ Public Class Stock
 
             ' ruta_xls is joined to the file name with no separator, so the setting must end with
             ' one.
-            If idmodulo = 30 And System.Configuration.ConfigurationManager.AppSettings("ruta_xls") <> Nothing Then
+            If idmodulo = General.eModulo.POS_Online And System.Configuration.ConfigurationManager.AppSettings("ruta_xls") <> Nothing Then
                 Archivo = "ExistenciasCriterios_Productos_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xls"
                 GridView1.ExportToXls(System.Configuration.ConfigurationManager.AppSettings("ruta_xls") + Archivo)
                 AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", Archivo), "OK", My.Resources.ok)
