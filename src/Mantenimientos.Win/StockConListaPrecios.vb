@@ -85,7 +85,7 @@ Public Class StockConListaPrecios
         ' Only module 30 with a ruta_xls setting writes to that folder, under a timestamped name,
         ' without opening the file. The setting is concatenated directly, so it must end with a
         ' path separator.
-        If idmodulo = 30 And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
+        If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
             nombreArchivo = "AnalisisMovimientos_" + Date.Now().ToString("yyyyMMddHHmmss") + ".xls"
             PivotGridControl1.ExportToXls(System.Configuration.ConfigurationManager.AppSettings("ruta_xls") + nombreArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", nombreArchivo), "OK", My.Resources.ok)
