@@ -86,7 +86,7 @@ Partial Public Class StockFecha
     Public Sub ValidaUsuario()
         Try
             Select Case Me.Idmodulo
-                Case 28
+                Case General.eModulo.Inventarios
                     ' The IIf result maps onto BarItemVisibility, where 0 is Always and 1 is
                     ' Never. Only module 28 changes these buttons; any other module keeps the
                     ' visibility set in the designer.
@@ -107,7 +107,7 @@ Partial Public Class StockFecha
         ' ruta_xls is joined to the file name with no separator added, so the setting must end
         ' with a path separator. The timestamp keeps exports made in different seconds from
         ' overwriting each other.
-        If Idmodulo = 30 And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
+        If Idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
             nameFile = "StockFecha_Productos_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xls"
             GridView1.ExportToXls(ConfigurationManager.AppSettings("ruta_xls") & nameFile)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", nameFile), "OK", My.Resources.ok)
@@ -135,7 +135,7 @@ Partial Public Class StockFecha
         ValidaUsuario()
 
         Try
-            If Idmodulo = 30 Then
+            If Idmodulo = General.eModulo.POS_Online Then
                 dt = Almacen_BL.Lista_CB_Externo(False, "", 0)
             Else
                 dt = Almacen_BL.Lista_CB_Externo(False, "", 0)
