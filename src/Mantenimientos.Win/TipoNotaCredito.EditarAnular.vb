@@ -22,7 +22,7 @@ Partial Public Class TipoNotaCredito
 
                 ' This credential, or credential 84, always uses the Ecuador editor; Exit Sub
                 ' skips the POS and standard editors.
-                If General.CredencialSistema = General.eCredencial.SISTEMA_VENTA_ECUADOR Or General.CredencialSistema = 84 Then
+                If General.CredencialSistema = General.eCredencial.SISTEMA_VENTA_ECUADOR Or General.CredencialSistema = General.eCredencial.Version_Demo_Ecuador Then
                     With New Tran_Documento_Venta_Ecuador_Edit
                         .Id_Registro = BandedGridView1.GetFocusedRowCellValue("idtransaccion")
                         .Tag = "DOCUMENTO-" & BandedGridView1.GetFocusedRowCellValue("idtransaccion")

@@ -179,7 +179,7 @@ Partial Public Class TipoNotaCredito
             ' Only modules 5000 and 26 can show all companies. The others hide the box and force
             ' it to False, so their queries always filter by company.
             Select Case idmodulo
-                Case 5000, 26
+                Case General.eModulo.Gerencial_Ventas, General.eModulo.Comercial
                     chkCorporativo.Visible = True
                     chkCorporativo.EditValue = True
                 Case Else
