@@ -28,7 +28,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                         ' Each pass of this loop opens its own preview. The main listing is
                         ' rebuilt every time and only the subreport row changes, taken from the
                         ' current installment d.
-                        If TelviZo.BusinessEntities.General.CredencialSistema = 38 Then
+                        If TelviZo.BusinessEntities.General.CredencialSistema = TelviZo.BusinessEntities.General.eCredencial.Welrorel Then
                             For Each d As DataRow In TB_Cuota.Rows
 
                                 Dim ds As New DataSet
