@@ -516,7 +516,7 @@ Public Class DescuentosPreferenciales2Edit
                 gvCategoriasItem.RefreshData()
                 gvCategoriasItem.RefreshData()
 
-                'Bug #2084 Se deseleccionan todas las filas -->> Necesita refrescar los descuentos de las categorias
+                'Se deseleccionan todas las filas -->> Necesita refrescar los descuentos de las categorias
                 If gvPrincipal.GetSelectedRows.Length > 0 Then
                     FiltraCategoria(gvPrincipal.GetSelectedRows(0))
                 End If
