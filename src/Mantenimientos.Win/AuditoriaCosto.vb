@@ -685,7 +685,7 @@ Public Class AuditoriaCosto
             sYear = DateTime.Now.Day.ToString
 
             sErrorDate = sDay & sMonth & sYear
-            sErrorTime = "" & DateTime.Now.ToShortDateString.ToString & " " & DateTime.Now.ToLongTimeString.ToString & " ==> "
+            sErrorTime = "" & DateTime.Now.ToShortDateString & " " & DateTime.Now.ToLongTimeString & " ==> "
 
             Dim sw As New StreamWriter(path, True)
             sFullLog = sErrorTime
