@@ -60,7 +60,7 @@ Public Class CostoPorProducto
         My.Computer.FileSystem.DeleteFile(stempFolder)
         ' Appending a suffix gives a new path ending in ".xls", e.g. "tmp5.tmp" becomes
         ' "tmp5.tmp_datos.xls".
-        stempFolder = stempFolder.ToString + "_datos.xls"
+        stempFolder = stempFolder + "_datos.xls"
 
         gvPrincipal.ExportToXls(stempFolder)
 
