@@ -110,9 +110,9 @@ Partial Public Class FacturarPedidos
 
     Public Sub movimientoDocumentoMasivo(BEx As Documento_Transaccion_BE, payment_gateway As String)
 
-        ' A payment_gateway of Nothing throws on ToString. The upper-casing makes "mercado_pago"
+        ' A payment_gateway of Nothing throws on ToUpper. The upper-casing makes "mercado_pago"
         ' match too. Any other gateway empties BEmovimiento, so that order saves no payment line.
-        Dim payment_gatewayMAY As String = payment_gateway.ToString.ToUpper
+        Dim payment_gatewayMAY As String = payment_gateway.ToUpper
         Select Case payment_gatewayMAY
             Case "MERCADO_PAGO"
 
