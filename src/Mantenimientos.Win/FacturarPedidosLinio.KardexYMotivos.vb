@@ -111,10 +111,10 @@ Partial Public Class FacturarPedidosLinio
 
     ''' <summary>
     ''' Only the MERCADO_PAGO gateway, compared case-insensitively, produces a bank movement; any other empties BEmovimiento.
-    ''' payment_gateway must not be Nothing, since ToString is called on it.
+    ''' payment_gateway must not be Nothing, since ToUpper is called on it.
     ''' </summary>
     Sub movimientoDocumentoMasivo(ByVal BEx As Documento_Transaccion_BE, ByVal payment_gateway As String)
-        If payment_gateway.ToString.ToUpper = "MERCADO_PAGO" Then
+        If payment_gateway.ToUpper = "MERCADO_PAGO" Then
             Dim BEmovimientolinio As New Documento_Transaccion_BE.MovimientoBE
             Dim tbCuentaBanco As DataTable = Cuenta_Banco_BL.Listar_Todos("a.idsucursal=" + Configuration.ConfigurationManager.AppSettings("idsucursal"))
             Dim codigo_banco As String = String.Empty
