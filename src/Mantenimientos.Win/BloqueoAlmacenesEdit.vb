@@ -50,9 +50,7 @@ Public Class BloqueoAlmacenesEdit
     ''' be stored.
     ''' </summary>
     Function validar() As Boolean
-        Dim vR = False
-
-        Return vR
+        Return False
     End Function
 
     Sub guardar()
