@@ -77,8 +77,7 @@ Partial Public Class CobranzaDocumento
 
 
     Public Function validar() As Boolean
-        Dim b As Boolean = False
-        Return b
+        Return False
 
     End Function
 
