@@ -96,9 +96,8 @@ Public Class CriteriosExteriorEdit
     End Sub
 
     Public Function validar() As Boolean
-        Dim out As Boolean = False
         '---Validar
-        Return out
+        Return False
     End Function
 
     Public Sub guardar()
