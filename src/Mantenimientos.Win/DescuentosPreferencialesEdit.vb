@@ -130,9 +130,7 @@ Public Class DescuentosPreferencialesEdit
     End Sub
 
     Function validar() As Boolean
-        Dim val As Boolean = False
-
-        Return val
+        Return False
     End Function
 
     Sub guardar()
