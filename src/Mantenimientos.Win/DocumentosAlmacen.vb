@@ -82,9 +82,7 @@ Public Class DocumentosAlmacen
         Me.Close()
     End Sub
     Public Function validar() As Boolean
-        Dim rpta As Boolean = False
-
-        Return rpta
+        Return False
     End Function
 
     Public Sub guardar()
