@@ -94,9 +94,7 @@ Public Class DocumentosMotivosEdit
     End Sub
 
     Function validar() As Boolean
-        Dim bRpta As Boolean = False
-
-        Return bRpta
+        Return False
     End Function
 
     Sub guardar()
