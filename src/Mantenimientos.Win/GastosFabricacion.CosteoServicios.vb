@@ -112,9 +112,7 @@ Partial Public Class GastosFabricacion
     End Sub
 
     Public Function validar() As Boolean
-        Dim rpta As Boolean = False
-
-        Return rpta
+        Return False
     End Function
 
     Public Sub guardar()
