@@ -94,11 +94,9 @@ Partial Public Class CierreCaja
     End Sub
 
     Function valida_movimientos() As Boolean
-        Dim Bol As Boolean = False
         ' The branch comes from the "idsucursal" app setting here, not from IdSucursal as in the
         ' Existe lookups.
-        Bol = TelviZo.BusinessLogic.CierreCaja_BL.Valida_Movimientos(CInt(System.Configuration.ConfigurationManager.AppSettings("idsucursal")), Me.deFechaInicio.EditValue)
-        Return Bol
+        Return TelviZo.BusinessLogic.CierreCaja_BL.Valida_Movimientos(CInt(System.Configuration.ConfigurationManager.AppSettings("idsucursal")), Me.deFechaInicio.EditValue)
     End Function
 
     Private Sub btnCerrarDeposito_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCerrarDeposito.ItemClick
