@@ -74,7 +74,7 @@ Public Class AnalisisDistribucionComercial
             ' Modules 5000 and 26 get every branch. Any other module is limited to the idsucursal
             ' set in the application's config file.
             Select Case idmodulo
-                Case 5000, 26
+                Case General.eModulo.Gerencial_Ventas, General.eModulo.Comercial
                     where = ""
                 Case Else
                     where = "j.idsucursal = '" & System.Configuration.ConfigurationManager.AppSettings("idsucursal") & "'"
