@@ -134,7 +134,7 @@ Public Class AnalisisEncuesta
 
         ' The configured ruta_xls is joined to the file name with no separator, so it has to end
         ' with one. The timestamp keeps each export's name unique.
-        If idmodulo = 30 And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
+        If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
             nombreArchivo = "AnalisisVentas_" + Date.Now.ToString("yyyyMMddHHmmss") + ".xls"
             PivotGridControl1.ExportToXls(System.Configuration.ConfigurationManager.AppSettings("ruta_xls") + nombreArchivo, xO1)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", nombreArchivo), "OK", My.Resources.ok)
