@@ -152,7 +152,7 @@ Public Class AnalisisMovimientos
     ''' </summary>
     Sub Buscar_Incio()
         Try
-            If idmodulo = 30 Then
+            If idmodulo = General.eModulo.POS_Online Then
                 If Filtro <> "" Then
                     ' When idmodulo is 30, results are limited to the warehouse id in the
                     ' idalmacen app setting.
@@ -278,7 +278,7 @@ Public Class AnalisisMovimientos
         Dim optionsXlsxEx As New DevExpress.XtraPrinting.XlsxExportOptionsEx()
         optionsXlsxEx.ExportType = DevExpress.Export.ExportType.DataAware
 
-        If idmodulo = 30 And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xlsx")) Then
+        If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xlsx")) Then
             ' The timestamp gives each export its own file name. ruta_xlsx is joined directly, so
             ' it must end with a path separator.
             str = "AnalisisMovimientos_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xlsx"
