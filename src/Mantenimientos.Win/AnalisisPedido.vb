@@ -147,7 +147,7 @@ Public Class AnalisisPedido
         ' For module 30 with "ruta_xls" set, the file goes straight into that folder with a
         ' 14-digit timestamp name and is not opened. The setting is joined to the name as is, so
         ' it must end with a path separator.
-        If idmodulo = 30 And Not System.String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
+        If idmodulo = TelviZo.BusinessEntities.General.eModulo.POS_Online And Not System.String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
             cFileName = "AnalisisPedido_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xlsx"
             PivotGridControl1.ExportToXlsx(System.Configuration.ConfigurationManager.AppSettings("ruta_xls") & cFileName)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", cFileName), "OK", My.Resources.ok)
