@@ -79,7 +79,7 @@ Public Class AnalisisStock
         Dim NombreArchivo As String
         ' ruta_xls is joined directly to the file name, so it must end with a path separator.
         ' Other modules, or a missing setting, fall through to a temp .xlsx.
-        If idmodulo = 30 And System.Configuration.ConfigurationManager.AppSettings("ruta_xls") <> Nothing Then
+        If idmodulo = eModulo.POS_Online And System.Configuration.ConfigurationManager.AppSettings("ruta_xls") <> Nothing Then
             NombreArchivo = "Analisis_Stock_" & Date.Now.ToString("yyyyMMddHHmmss") & ".xls"
             PivotGridControl1.ExportToXls(System.Configuration.ConfigurationManager.AppSettings("ruta_xls") & NombreArchivo, ExportOpts)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", NombreArchivo), "OK", My.Resources.ok)
@@ -104,7 +104,7 @@ Public Class AnalisisStock
             validaUsuario()
             personaliza()
             CargaPlantillas()
-            If idmodulo = 30 Then
+            If idmodulo = eModulo.POS_Online Then
                 cbAlmacen.Properties.DataSource = Almacen_BL.Lista_CB_Externo(False, "", 0)
                 chkStockCorporativo.Visible = False
                 CheckEdit1.EditValue = True
