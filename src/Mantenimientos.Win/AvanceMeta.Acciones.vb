@@ -95,7 +95,7 @@ Partial Public Class AvanceMeta
     Public Sub exportar()
         ' ruta_xls is joined without a separator, so it must end with one. The name carries a
         ' timestamp down to the second, giving a 14-digit stamp.
-        If idmodulo = 30 And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
+        If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
             Dim temp As String = "datos_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xls"
             gvPrincipal.ExportToXls(ConfigurationManager.AppSettings("ruta_xls") & temp)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", temp), "OK", My.Resources.ok)
