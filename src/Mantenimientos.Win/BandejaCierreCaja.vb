@@ -78,13 +78,13 @@ Public Class BandejaCierreCaja
         Try
 
             Select Case idmodulo
-                Case 26
+                Case General.eModulo.Comercial
 
                     chkCorporativo.Visible = True
                     btnExportar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
                     btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             
-                Case 30
+                Case General.eModulo.POS_Online
                     chkCorporativo.Visible = False
                     btnExportar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                     btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -104,9 +104,9 @@ Public Class BandejaCierreCaja
         Try
 
             Select Case idmodulo
-                Case 26
+                Case General.eModulo.Comercial
                     btnCerrarDeposito.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                Case 30
+                Case General.eModulo.POS_Online
                     btnCerrarDeposito.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             End Select
 
@@ -116,10 +116,10 @@ Public Class BandejaCierreCaja
             deFechaFin.EditValue = Now
 
             Select Case idmodulo
-                Case 26
+                Case General.eModulo.Comercial
 
                     TablaCaja = CuentaBanco_BL.Lista_CB_BandejaCierre(True, "flag_pos='S' ")
-                Case 30
+                Case General.eModulo.POS_Online
                     TablaCaja = CuentaBanco_BL.Lista_CB(False, "flag_pos='S' and a.idsucursal = '" & ConfigurationManager.AppSettings("idsucursal") & "'")
             End Select
             cbCaja.Properties.DataSource = TablaCaja
@@ -128,9 +128,9 @@ Public Class BandejaCierreCaja
             ' bank code and account match the app settings, and keeps that row's indice.
             For Each Fila In TablaCaja.Rows
                 Select Case idmodulo
-                    Case 26
+                    Case General.eModulo.Comercial
                         i = i + 1
-                    Case 30
+                    Case General.eModulo.POS_Online
                         If Fila("codigo_banco") = ConfigurationManager.AppSettings("codigo_banco") And Fila("cuenta_banco") = ConfigurationManager.AppSettings("cuenta_banco") Then
                             Contador = Fila("indice")
                             Exit For
@@ -174,7 +174,7 @@ Public Class BandejaCierreCaja
         frmventa.origenForm = 4
         frmventa.idmodulo = idmodulo
         Select Case idmodulo
-            Case 26
+            Case General.eModulo.Comercial
                 If gvDetalle.GetFocusedRowCellValue("FECHA_CIERRE") <> Nothing Then
 
                     frmventa.fechaIni = gvDetalle.GetFocusedRowCellValue("FECHA_CIERRE")
@@ -185,7 +185,7 @@ Public Class BandejaCierreCaja
 
                 End If
 
-            Case 30
+            Case General.eModulo.POS_Online
                 frmventa.fechaIni = gvDetalle.GetFocusedRowCellValue("FECHA_CIERRE")
 
                 frmventa.IdEmpresa = gvDetalle.GetFocusedRowCellValue("IDEMPRESA")
@@ -231,7 +231,7 @@ Public Class BandejaCierreCaja
                 For Each Fila In TablaCaja.Rows
                     If Fila("indice") = valorCaja Then
                         Select Case idmodulo
-                            Case 26
+                            Case General.eModulo.Comercial
                                 ' In module 26, indice 0 means a company-wide listing for the
                                 ' configured company code.
                                 If valorCaja = 0 Then
@@ -239,7 +239,7 @@ Public Class BandejaCierreCaja
                                 Else
                                     TB = CierreCaja_BL.Listar_Todos_Cabecera(fechaIni, fechaFin, " and A.IDEMPRESA='" & Fila("idempresa") & "'AND A.IDSUCURSAL='" & Fila("idsucursal") & "'  AND A.CUENTA_BANCO='" & Fila("cuenta_banco") & "' ")
                                 End If
-                            Case 30
+                            Case General.eModulo.POS_Online
                                 TB = CierreCaja_BL.Listar_Todos_Cabecera(fechaIni, fechaFin, " and A.IDEMPRESA='" & Fila("idempresa") & "'AND A.IDSUCURSAL='" & Fila("idsucursal") & "'  AND A.CUENTA_BANCO='" & Fila("cuenta_banco") & "' ")
 
                         End Select
