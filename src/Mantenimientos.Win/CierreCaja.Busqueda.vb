@@ -97,12 +97,12 @@ Partial Public Class CierreCaja
     Sub ValidaUsuario()
         Try
             Select Case idmodulo
-                Case 26
+                Case TelviZo.BusinessEntities.General.eModulo.Comercial
                     btnExportar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
                     btnAbrirGaveta.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                     btnCambioMoneda.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                     btnBuscar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-                Case 30
+                Case TelviZo.BusinessEntities.General.eModulo.POS_Online
                     btnExportar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                     btnAbrirGaveta.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
                     btnCambioMoneda.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
