@@ -117,9 +117,9 @@ Partial Public Class CierreCaja
                     ' Module 26 is refused and module 30 asks for confirmation; any other module
                     ' gets no message.
                     Select Case Me.idmodulo
-                        Case 26
+                        Case General.eModulo.Comercial
                             AlertControl1.Show(Me, "Error", "Ud. no puede realizar el Cierre de esta Caja", "error", My.Resources.problema)
-                        Case 30
+                        Case General.eModulo.POS_Online
                             Dim Msg As New Mensaje_Confirmacion
                             Msg.Titulo = "Confirmacion Deposito"
                             Msg.Mensaje = "Esta seguro de cerrar deposito sin ventas en efectivo?"
