@@ -66,11 +66,11 @@ Public Class CierreDeposito
     Public Sub ValidaUsuario()
         Try
             Select Case idmodulo
-                Case 26
+                Case General.eModulo.Comercial
                     Me.btnGrabar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                     Me.btnLiberar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
                     btnCambioFechaDeposito.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                Case 30
+                Case General.eModulo.POS_Online
                     Me.btnGrabar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
                     Me.btnLiberar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                     btnCambioFechaDeposito.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
