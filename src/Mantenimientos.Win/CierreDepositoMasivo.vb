@@ -73,10 +73,10 @@ Public Class CierreDepositoMasivo
     Public Sub ValidaUsuario()
         Try
             Select Case idmodulo
-                Case 26
+                Case General.eModulo.Comercial
                     btnGrabar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                     btnLiberar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-                Case 30
+                Case General.eModulo.POS_Online
                     btnGrabar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
                     btnLiberar.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             End Select
