@@ -154,7 +154,7 @@ Public Class Con_Movimiento_Cuenta_Banco
         Dim _filename As String
         ' The export goes to the ruta_xls folder only for module 30 when that setting is present.
         ' The path is concatenated as is, so the setting must end with a separator.
-        If idmodulo = 30 And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
+        If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
             ' The yyyyMMddHHmmss stamp adds 14 digits, which keeps exports made in different
             ' seconds apart.
             _filename = "Movimientos_Caja_Banco_" + Date.Now.ToString("yyyyMMddHHmmss") + ".xls"
