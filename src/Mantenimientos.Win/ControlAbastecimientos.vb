@@ -109,7 +109,7 @@ Public Class ControlAbastecimientos
 
         ' Only module 30 with ruta_xls configured writes to that folder; the path is joined
         ' directly, so ruta_xls needs a trailing separator.
-        If idmodulo = 30 And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
+        If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
             ' The timestamp has fourteen digits down to the second, so two exports in the same
             ' second share a name.
             registros = "ControlAbastecimientos_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xls"
