@@ -184,7 +184,7 @@ Partial Public Class DMAnalisisXcanal
         ' Module 30 with ruta_xls set writes to the configured folder. The name is concatenated
         ' directly, so ruta_xls must end with a path separator. This export does not use
         ' opcionesExportarXLSX.
-        If idmodulo = 30 And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
+        If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
 
             ' The timestamp gives each export a distinct name, to the second.
             Dim nombre = "AnalisisVentas_" + Date.Now.ToString("yyyyMMddHHmmss") + ".xlsx"
