@@ -171,7 +171,7 @@ Partial Public Class DMMovimientos
     Public Sub Exportar()
         Dim options As New XlsxExportOptionsEx With {.ExportType = DevExpress.Export.ExportType.WYSIWYG}
         Dim rutaArchivo As String
-        If idmodulo = 30 And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xlsx")) Then
+        If idmodulo = eModulo.POS_Online And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xlsx")) Then
 
             rutaArchivo = "AnalisisMovimientos_" & System.DateTime.Now.ToString("yyyyMMddHHmmss") & ".xlsx"
             PivotGridControl1.ExportToXlsx(ConfigurationManager.AppSettings("ruta_xlsx") & rutaArchivo, options)
