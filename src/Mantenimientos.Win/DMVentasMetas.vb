@@ -92,7 +92,7 @@ Public Class DMVentasMetas
             .AllowCellMerge = DevExpress.Utils.DefaultBoolean.False, .AllowGrouping = DevExpress.Utils.DefaultBoolean.False}
 
         Dim nomArchivo As String
-        If idmodulo = 30 And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
+        If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
             nomArchivo = "AnalisisVentas_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xlsx"
             ' The configured path is joined without a separator, so ruta_xls must end with one.
             gcPrincipal.ExportToXlsx(System.Configuration.ConfigurationManager.AppSettings("ruta_xls") & nomArchivo)
