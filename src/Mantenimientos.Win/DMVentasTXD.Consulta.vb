@@ -163,7 +163,7 @@ Partial Public Class DMVentasTXD
 
         Dim FileName As String
 
-        If idmodulo = 30 And Not String.IsNullOrEmpty(Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
+        If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
             FileName = "AnalisisVentas_TxD_" + Date.Now.ToString("yyyyMMddHHmmss") + ".xlsx"
             PivotGridControl1.ExportToXlsx(Configuration.ConfigurationManager.AppSettings("ruta_xls") + FileName)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", FileName), "OK", My.Resources.ok)
