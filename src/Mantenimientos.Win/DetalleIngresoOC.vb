@@ -83,7 +83,7 @@ Public Class DetalleIngresoOC
         End If
 
         ' Module 5008 fixes the document type to "005" and locks it.
-        If idmodulo = 5008 Then
+        If idmodulo = TelviZo.BusinessEntities.General.eModulo.Inventarios_Externo Then
             busDocumentoFactura.Codigo = "005"
             busDocumentoFactura.Enabled = False
         End If
