@@ -87,7 +87,7 @@ Public Class DevolucionCD
             Objeto.idtipo = gvPrincipal.GetFocusedRowCellValue("idtipo")
             Objeto.tipo = gvPrincipal.GetFocusedRowCellValue("tipo")
 
-            Objeto.idmodulo = 28
+            Objeto.idmodulo = General.eModulo.Inventarios
             Objeto.padre = Me
 
 
