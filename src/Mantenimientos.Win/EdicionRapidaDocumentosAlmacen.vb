@@ -126,7 +126,7 @@ Public Class EdicionRapidaDocumentosAlmacen
                 TBDoc = Kardex_BL.buscaDocumento(BE)
                 If Not IsNothing(TBDoc) Then
                     ' A duplicate blocks the save unless idmodulo is 5008.
-                    If TBDoc.Rows.Count > 0 And idmodulo <> 5008 Then
+                    If TBDoc.Rows.Count > 0 And idmodulo <> General.eModulo.Inventarios_Externo Then
                         AlertControl1.Show(Me, "Advertencia", "Documento repetido en : " & vbNewLine & TBDoc.Rows(0).Item("almacen") & vbNewLine & TBDoc.Rows(0).Item("fecha") & vbNewLine & TBDoc.Rows(0).Item("documento"), "", My.Resources.warning)
                         Exit Sub
                     End If
