@@ -52,12 +52,12 @@ Public Class Firmas
             ' Idmodulo must be set before the form loads. Any value other than 22 or 28 leaves the
             ' buttons as the designer shows them.
             Select Case Me.Idmodulo
-                Case 22
+                Case eModulo.Compras
 
                     btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FIMAGEN1, eTipoAcceso.Add), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FIMAGEN1, eTipoAcceso.Edit), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnEliminar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FIMAGEN1, eTipoAcceso.Delete), BarItemVisibility.Always, BarItemVisibility.Never)
-                Case 28
+                Case eModulo.Inventarios
                     btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FIGEN, eTipoAcceso.Add), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FIGEN, eTipoAcceso.Edit), BarItemVisibility.Always, BarItemVisibility.Never)
                     btnEliminar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.FIGEN, eTipoAcceso.Delete), BarItemVisibility.Always, BarItemVisibility.Never)
