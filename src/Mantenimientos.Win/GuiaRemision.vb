@@ -150,7 +150,7 @@ Public Class GuiaRemision
 
             ' Module 5008 uses the external warehouse list and a print-oriented layout. Every
             ' other module hides the print flag and folio columns instead.
-            If Idmodulo <> 5008 Then
+            If Idmodulo <> General.eModulo.Inventarios_Externo Then
                 cbAlmacen.Properties.DataSource = Almacen_BL.Lista_CB_Externo(True, "", 0)
                 For Each col As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
                     If col.FieldName = "a.flag_impreso" Or col.FieldName = "folio2" Then
@@ -264,7 +264,7 @@ Public Class GuiaRemision
             If GuiaIngreso Then
                 TB = Kardex_BL.Listar_Todos_Cabecera(IdAlmacen, fechaIni, fechaFin, "a.codigo_documento='040'")
             Else
-                If Idmodulo <> 5008 Then
+                If Idmodulo <> General.eModulo.Inventarios_Externo Then
                     TB = Kardex_BL.Listar_Todos_Cabecera(IdAlmacen, fechaIni, fechaFin, "a.codigo_documento='005'")
                 Else
                     ' For module 5008 with flag_impreso set, only guides not yet printed are
@@ -307,7 +307,7 @@ Public Class GuiaRemision
 
         ' The folder path and file name are joined directly, so ruta_xls must end with a path
         ' separator. The timestamp gives one file per second, 14 digits long.
-        If Idmodulo = 30 And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings.Item("ruta_xls")) Then
+        If Idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings.Item("ruta_xls")) Then
             sArchivo = "Guia_Remision_" & Date.Now.ToString("yyyyMMddHHmmss") & ".xls"
             GridView1.ExportToXls(ConfigurationManager.AppSettings.Item("ruta_xls") & sArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", sArchivo), "OK", My.Resources.ok)
@@ -504,7 +504,7 @@ Public Class GuiaRemision
                 frm.Codigo_documento = GridView1.GetFocusedRowCellValue("codigo_documento")
                 ' In module 5008 only the folio can be changed. Every other field of the
                 ' quick-edit form is locked.
-                If Idmodulo = 5008 Then
+                If Idmodulo = General.eModulo.Inventarios_Externo Then
                     frm.chkFolio.Checked = True
 
                     frm.chkFolio.Enabled = False
@@ -534,7 +534,7 @@ Public Class GuiaRemision
     Public Sub validaUsuario()
         Try
             Select Case Idmodulo()
-                Case 28
+                Case General.eModulo.Inventarios
                     ' IIf yields 0 for Always and 1 for Never, so a missing permission hides the
                     ' button. Quick edit is checked against a different program than the other
                     ' buttons.
@@ -548,7 +548,7 @@ Public Class GuiaRemision
 
                 ' Module 5008 uses a fixed button set with no permission lookup. Modules other
                 ' than 28 and 5008 keep the designer defaults.
-                Case 5008
+                Case General.eModulo.Inventarios_Externo
 
                     btnNuevo.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
                     btnEditar.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
