@@ -527,7 +527,7 @@ Public Class GuiaRemisionCorporativo
             ' Permissions are applied only for module 28. Other modules keep the designer
             ' defaults, with every button visible.
             Select Case Idmodulo
-                Case 28
+                Case eModulo.Inventarios
                     btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Parte_Facturacion, Definiciones.eTipoAcceso.Nuevo), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
                     btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Parte_Facturacion, Definiciones.eTipoAcceso.Edicion), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
                     btnAnular.Visibility = IIf(UsuarioBL.EsAccesible(ePrograma.Parte_Facturacion, Definiciones.eTipoAcceso.Anular), DevExpress.XtraBars.BarItemVisibility.Always, DevExpress.XtraBars.BarItemVisibility.Never)
