@@ -244,7 +244,7 @@ Partial Public Class ImpresionEtiquetas
         ' The ruta_xls setting is joined to the file name directly, so it must end with a path
         ' separator. The yyyyMMddHHmmss stamp has 14 digits, so two exports in the same second
         ' share a name.
-        If idmodulo = 30 And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
+        If idmodulo = General.eModulo.POS_Online And Not String.IsNullOrEmpty(System.Configuration.ConfigurationManager.AppSettings("ruta_xls")) Then
             Nombre_Archivo = "Impresion_Etiquetas_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xls"
             gvProductos1.ExportToXls(System.Configuration.ConfigurationManager.AppSettings("ruta_xls") & Nombre_Archivo)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", Nombre_Archivo), "OK", My.Resources.Resources.ok)
