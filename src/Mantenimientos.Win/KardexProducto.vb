@@ -562,7 +562,7 @@ Public Class KardexProducto
         Dim sFile As String
         ' Module 30 with ruta_xls set writes a timestamped file to that folder. The path is
         ' concatenated as-is, so the setting must end with a separator.
-        If idmodulo = 30 And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
+        If idmodulo = eModulo.POS_Online And Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("ruta_xls")) Then
             sFile = "Kardex_Producto_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xls"
             gvKardex.ExportToXls(ConfigurationManager.AppSettings("ruta_xls") & sFile)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", sFile), "OK", My.Resources.ok)
