@@ -120,18 +120,18 @@ Public Class BandejaDesaprobacionOC
                     ' exists, that approver is e-mailed and the approval is saved with requerido
                     ' "N". If none exists, the row's own requerido value is sent instead.
                     If gvCabecera.GetFocusedRowCellValue("nivel") > 0 Then
-                        Dim dato As New Hashtable
-                        dato = TelviZo.BusinessLogic.Compra_Orden_BL.buscaAprobadorSuperior(gvCabecera.GetFocusedRowCellValue("idbandeja"), gvCabecera.GetFocusedRowCellValue("nivel"), False)
+                        Dim aprobadorSuperior As New Hashtable
+                        aprobadorSuperior = TelviZo.BusinessLogic.Compra_Orden_BL.buscaAprobadorSuperior(gvCabecera.GetFocusedRowCellValue("idbandeja"), gvCabecera.GetFocusedRowCellValue("nivel"), False)
                         Dim requerido As String
-                        If Not IsNothing(dato) Then
+                        If Not IsNothing(aprobadorSuperior) Then
                             requerido = "N"
                             Dim email As String = ""
                             Dim mensaje As String = ""
                             Dim asunto As String = ""
                             asunto = "OC " & gvCabecera.GetFocusedRowCellValue("documento") & " | " & gvCabecera.GetFocusedRowCellValue("titulo_uso") & " Por Aprobar"
-                            email = dato("email")
+                            email = aprobadorSuperior("email")
                             mensaje += "Usted tiene una nueva OC por aprobar en la bandeja de su sistema de compras<br><br>"
-                            mensaje = mensaje & " " & dato("nombre") & "<BR>"
+                            mensaje = mensaje & " " & aprobadorSuperior("nombre") & "<BR>"
                             mensaje = mensaje & "<br><br><br><br>Torberio: Sistema de Compras"
                             TelviZo.BusinessLogic.Varios_BL.envioEmail("", email.Substring(0, email.Length), asunto, mensaje, "N", "", System.Configuration.ConfigurationManager.AppSettings("idgestor"))
                         Else
