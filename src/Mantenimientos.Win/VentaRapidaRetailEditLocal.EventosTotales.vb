@@ -237,20 +237,20 @@ Partial Public Class VentaRapidaRetailEditLocal
 
     Sub Carcular_Afecto_InAfecto()
         Dim r As DataRow
-        Dim X As Decimal
+        Dim afectoConDescuento As Decimal
         T_Afecto = 0
         T_Inafecto = 0
 
         For Each r In Tabla.Rows
-            X = 0
+            afectoConDescuento = 0
             ' The discount is applied to each row before tax is removed. When rounding is on,
             ' each row is rounded on its own, so the sum can differ from rounding the whole
             ' total. Example: 118 with 0% discount and igv 18 adds 100.
-            X = r.Item("total_afecto") - ((txtDscto.EditValue / 100) * (r.Item("total_afecto")))
+            afectoConDescuento = r.Item("total_afecto") - ((txtDscto.EditValue / 100) * (r.Item("total_afecto")))
             If ConfigurationManager.AppSettings.Item("redondea_igv_pos") = "S" Then
-                T_Afecto = T_Afecto + Math.Round((X) / (1 + (CDbl(ConfigurationManager.AppSettings.Item("igv")) / 100)))
+                T_Afecto = T_Afecto + Math.Round((afectoConDescuento) / (1 + (CDbl(ConfigurationManager.AppSettings.Item("igv")) / 100)))
             Else
-                T_Afecto = T_Afecto + ((X) / (1 + (CDbl(ConfigurationManager.AppSettings.Item("igv")) / 100)))
+                T_Afecto = T_Afecto + ((afectoConDescuento) / (1 + (CDbl(ConfigurationManager.AppSettings.Item("igv")) / 100)))
             End If
 
             ' Exempt amounts are added without the discount.

@@ -129,7 +129,7 @@ Partial Public Class VentaRapidaRetailEditLocal
                 BE_Mov_CajaVenta_Cuotas_Add.Cuenta_Banco = ConfigurationManager.AppSettings("cuenta_banco")
 
                 BE_Mov_CajaVenta_Cuotas_Add.Importe_Total = CDec(fila("importe"))
-                Dim fecha As Integer = 0
+                Dim numeroCuota As Integer = 0
                 Dim dias As Integer = 0
                 Dim Monto_Cuota As Decimal = 0
 
@@ -142,30 +142,30 @@ Partial Public Class VentaRapidaRetailEditLocal
                 End If
 
 
-                Dim tClasse2 As Movimiento_Caja_Venta_Cuotas_BE.DetalleBE
-                Dim tColleccion2 As New List(Of Movimiento_Caja_Venta_Cuotas_BE.DetalleBE)
+                Dim detalleCuota As Movimiento_Caja_Venta_Cuotas_BE.DetalleBE
+                Dim detallesCuotas As New List(Of Movimiento_Caja_Venta_Cuotas_BE.DetalleBE)
 
 
                 ' Instalment k+1 falls due (k+1)*30 days after the sale date: 30, 60, 90...
                 For k As Integer = 0 To fila("tarjeta_cuotas") - 1
-                    fecha = fecha + 1
+                    numeroCuota = numeroCuota + 1
                     dias = dias + 30
-                    tClasse2 = New Movimiento_Caja_Venta_Cuotas_BE.DetalleBE
-                    tClasse2.Cuota = fecha
-                    tClasse2.Fecha = BE.Fecha.AddDays(dias)
-                    tClasse2.Glosa = "PAGO POR TARJETA " & fila("forma_pagoventa")
-                    tClasse2.Codigo_Moneda = fila("codigo_moneda")
-                    tClasse2.Tipo_Cambio = Tipo_Cambio_Back
-                    tClasse2.Importe = Format(Monto_Cuota, "n")
-                    If k = fila("tarjeta_cuotas") - 1 Then tClasse2.Importe = fila("importe") - (fecha - 1) * tClasse2.Importe
-                    tClasse2.Codigo_Forma_PagoVenta = fila("codigo_forma_pagoventa")
+                    detalleCuota = New Movimiento_Caja_Venta_Cuotas_BE.DetalleBE
+                    detalleCuota.Cuota = numeroCuota
+                    detalleCuota.Fecha = BE.Fecha.AddDays(dias)
+                    detalleCuota.Glosa = "PAGO POR TARJETA " & fila("forma_pagoventa")
+                    detalleCuota.Codigo_Moneda = fila("codigo_moneda")
+                    detalleCuota.Tipo_Cambio = Tipo_Cambio_Back
+                    detalleCuota.Importe = Format(Monto_Cuota, "n")
+                    If k = fila("tarjeta_cuotas") - 1 Then detalleCuota.Importe = fila("importe") - (numeroCuota - 1) * detalleCuota.Importe
+                    detalleCuota.Codigo_Forma_PagoVenta = fila("codigo_forma_pagoventa")
 
-                    tColleccion2.Add(tClasse2)
+                    detallesCuotas.Add(detalleCuota)
                 Next
 
 
 
-                BE_Mov_CajaVenta_Cuotas_Add.Detalles = tColleccion2
+                BE_Mov_CajaVenta_Cuotas_Add.Detalles = detallesCuotas
 
                 BE_Mov_CajaVenta_Cuotas.Add(BE_Mov_CajaVenta_Cuotas_Add)
             End If
