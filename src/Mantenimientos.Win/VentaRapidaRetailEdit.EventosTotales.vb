@@ -249,12 +249,12 @@ Partial Public Class VentaRapidaRetailEdit
         T_Afecto = 0
         T_Inafecto = 0
         For Each Dr As DataRow In Tabla.Rows
-            Dim Temp As Decimal = 0
-            Temp = Dr("total_afecto") - ((txtDscto.EditValue / 100) * Dr("total_afecto"))
+            Dim afectoConDescuento As Decimal = 0
+            afectoConDescuento = Dr("total_afecto") - ((txtDscto.EditValue / 100) * Dr("total_afecto"))
             If ConfigurationManager.AppSettings("redondea_igv_pos") = "S" Then
-                T_Afecto = T_Afecto + (System.Math.Round(Temp / (1 + (CDbl(ConfigurationManager.AppSettings("igv")) / 100))))
+                T_Afecto = T_Afecto + (System.Math.Round(afectoConDescuento / (1 + (CDbl(ConfigurationManager.AppSettings("igv")) / 100))))
             Else
-                T_Afecto = T_Afecto + (Temp / (1 + (CDbl(ConfigurationManager.AppSettings("igv")) / 100)))
+                T_Afecto = T_Afecto + (afectoConDescuento / (1 + (CDbl(ConfigurationManager.AppSettings("igv")) / 100)))
             End If
             T_Inafecto = T_Inafecto + Dr("total_inafecto")
         Next

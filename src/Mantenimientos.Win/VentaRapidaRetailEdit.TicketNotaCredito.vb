@@ -135,7 +135,7 @@ Partial Public Class VentaRapidaRetailEdit
             fileName.WriteLine(StrDup(long_linea, "="))
 
 
-            Dim sbrind As Decimal
+            Dim precioConDescuento As Decimal
             For Each dr In Tabla.Rows
 
                 ' Rows with zero or negative quantity are neither printed nor counted in
@@ -146,22 +146,22 @@ Partial Public Class VentaRapidaRetailEdit
                         ' This is the unit price after the line discount. Price 50 at 10% gives
                         ' 45. With "S" it is rounded to whole units, and midpoints go to the even
                         ' number, so 44.5 becomes 44.
-                        sbrind = Math.Round(dr("precio_unitario") - ((dr("porc_descuento") / 100) * dr("precio_unitario")))
+                        precioConDescuento = Math.Round(dr("precio_unitario") - ((dr("porc_descuento") / 100) * dr("precio_unitario")))
 
                     Else
-                        sbrind = (dr("precio_unitario") - ((dr("porc_descuento") / 100) * dr("precio_unitario")))
+                        precioConDescuento = (dr("precio_unitario") - ((dr("porc_descuento") / 100) * dr("precio_unitario")))
                     End If
 
                     fileName.WriteLine((dr("codigo_producto")).ToString.PadRight(long_linea))
 
                     If dr("producto").ToString.Length > 16 Then
 
-                        fileName.WriteLine(dr("producto").Substring(0, 16).ToString.PadRight(16) + "" + Format(dr("cantidad"), "n").PadLeft(5) + " " + Format(sbrind, "n").PadLeft(8) + " " + Format(dr("importe_subtotal"), "n").PadLeft(8))
+                        fileName.WriteLine(dr("producto").Substring(0, 16).ToString.PadRight(16) + "" + Format(dr("cantidad"), "n").PadLeft(5) + " " + Format(precioConDescuento, "n").PadLeft(8) + " " + Format(dr("importe_subtotal"), "n").PadLeft(8))
                         cant_itmx = cant_itmx + dr("cantidad")
 
                     Else
 
-                        fileName.WriteLine(dr("producto").ToString.PadRight(16) + "" + Format(dr("cantidad"), "n").PadLeft(5) + " " + Format(sbrind, "n").PadLeft(8) + " " + Format(dr("importe_subtotal"), "n").PadLeft(8))
+                        fileName.WriteLine(dr("producto").ToString.PadRight(16) + "" + Format(dr("cantidad"), "n").PadLeft(5) + " " + Format(precioConDescuento, "n").PadLeft(8) + " " + Format(dr("importe_subtotal"), "n").PadLeft(8))
                         cant_itmx = cant_itmx + dr("cantidad")
 
                     End If
