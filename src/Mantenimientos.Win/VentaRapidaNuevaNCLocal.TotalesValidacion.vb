@@ -82,12 +82,12 @@ Partial Public Class VentaRapidaNuevaNCLocal
                 T_Afecto += 0.0
                 T_Inafecto += Fila("total_inafecto")
             Else
-                Dim aux As Decimal = 0
-                aux = Fila("importe_subtotal") - ((txtDscto.EditValue / 100) * Fila("importe_subtotal"))
+                Dim afectoConDescuento As Decimal = 0
+                afectoConDescuento = Fila("importe_subtotal") - ((txtDscto.EditValue / 100) * Fila("importe_subtotal"))
                 If ConfigurationManager.AppSettings("redondea_igv_pos") = "S" Then
-                    T_Afecto += Math.Round(aux / (1 + (IGV / 100)))
+                    T_Afecto += Math.Round(afectoConDescuento / (1 + (IGV / 100)))
                 Else
-                    T_Afecto += (aux / (1 + (IGV / 100)))
+                    T_Afecto += (afectoConDescuento / (1 + (IGV / 100)))
                 End If
 
                 T_Inafecto += Fila("total_inafecto")
