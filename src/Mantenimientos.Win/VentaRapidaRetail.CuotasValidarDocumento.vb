@@ -27,7 +27,7 @@ Partial Public Class VentaRapidaRetail
                 BE.Cuenta_Banco = System.Configuration.ConfigurationManager.AppSettings("cuenta_banco")
                 BE.Importe_Total = fila("importe")
 
-                Dim aux As Integer = 0
+                Dim numeroCuota As Integer = 0
                 Dim aux_dias As Integer = 0
                 Dim importe_cuota As Decimal = 0
                 If System.Configuration.ConfigurationManager.AppSettings("redondea_igv_pos") = "S" Then
@@ -43,13 +43,13 @@ Partial Public Class VentaRapidaRetail
                 ' The upper bound is inclusive, so this makes exactly tarjeta_cuotas entries,
                 ' numbered from 1.
                 For i As Integer = 0 To CInt(fila("tarjeta_cuotas") - 1)
-                    aux += 1
+                    numeroCuota += 1
                     ' Installments fall due every 30 days after the sale date. For 3 installments
                     ' that is +30, +60 and +90 days.
                     aux_dias += 30
 
                     Dim Be1 As New TelviZo.BusinessEntities.Movimiento_Caja_Venta_Cuotas_BE.DetalleBE
-                    Be1.Cuota = aux
+                    Be1.Cuota = numeroCuota
                     ' Me.BE is the sale document; the plain BE inside this loop is the installment
                     ' record declared above it, which hides the form field.
                     Be1.Fecha = Me.BE.Fecha.AddDays(aux_dias)
@@ -59,7 +59,7 @@ Partial Public Class VentaRapidaRetail
                     ' The amount passes through the "n" number format (two decimals) before it is
                     ' assigned.
                     Be1.Importe = Format(importe_cuota, "n")
-                    If i = CInt(fila("tarjeta_cuotas") - 1) Then Be1.Importe = fila("importe") - (aux - 1) * Be1.Importe
+                    If i = CInt(fila("tarjeta_cuotas") - 1) Then Be1.Importe = fila("importe") - (numeroCuota - 1) * Be1.Importe
                     Be1.Codigo_Forma_PagoVenta = fila("codigo_forma_pagoventa")
 
                     lista.Add(Be1)
