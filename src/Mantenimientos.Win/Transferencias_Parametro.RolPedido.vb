@@ -139,11 +139,11 @@ Partial Public Class Transferencias_Parametro
             ' Strips the leading "S" so the week matches the whitelist number: "S7" becomes "7",
             ' "S12" becomes "12".
             If currentSemana.Length = 2 Then
-                currentSemana = currentSemana.ToString.Substring(1, 1)
+                currentSemana = currentSemana.Substring(1, 1)
             End If
 
             If currentSemana.Length = 3 Then
-                currentSemana = currentSemana.ToString.Substring(1, 2)
+                currentSemana = currentSemana.Substring(1, 2)
             End If
 
             ' Days match on the first two letters of the Spanish day name against the column
@@ -173,11 +173,11 @@ Partial Public Class Transferencias_Parametro
             Dim currentSemana As String = View.GetRowCellDisplayText(Me.gvRolPedido.FocusedRowHandle, View.Columns("semana"))
 
             If currentSemana.Length = 2 Then
-                currentSemana = currentSemana.ToString.Substring(1, 1)
+                currentSemana = currentSemana.Substring(1, 1)
             End If
 
             If currentSemana.Length = 3 Then
-                currentSemana = currentSemana.ToString.Substring(1, 2)
+                currentSemana = currentSemana.Substring(1, 2)
             End If
 
             If (nombreDia.Substring(0, 2).ToUpper = currentColumnDayName.Substring(0, 2).ToUpper And nroSemana.ToString() = currentSemana) Then
