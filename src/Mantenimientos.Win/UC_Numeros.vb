@@ -174,7 +174,7 @@ Public Class UC_Numeros
         btnVCant = txt.Text
         If Valor = "." Then
             ' A second decimal point is ignored.
-            If btnVCant.ToString.Contains(".") Then Exit Sub
+            If btnVCant.Contains(".") Then Exit Sub
         End If
         CantAct = btnVCant.Length
         ' On an empty display, "." becomes "0." and a lone "0" is not shown. This keeps leading
@@ -195,7 +195,7 @@ Public Class UC_Numeros
             ' A MaxLength of 0 means no length limit, so only the decimal rule applies here.
             If popTexto.Properties.MaxLength = 0 Then
                 If dec <> "" Then
-                    If btnVCant.ToString.Contains(".") Then
+                    If btnVCant.Contains(".") Then
                         tmpStr = btnVCant.Substring(btnVCant.LastIndexOf(".") + 1)
                         If tmpStr = "" Then
                             txt.Text = txt.Text & Valor
@@ -222,7 +222,7 @@ Public Class UC_Numeros
                 ' full.
                 If CantAct < popTexto.Properties.MaxLength Then
                     If dec <> "" Then
-                        If btnVCant.ToString.Contains(".") Then
+                        If btnVCant.Contains(".") Then
                             tmpStr = btnVCant.Substring(btnVCant.LastIndexOf(".") + 1)
                             If tmpStr = "" Then
                                 txt.Text = txt.Text & Valor
