@@ -358,12 +358,12 @@ Partial Public Class VentaRapidaNuevaNCLocal
                 If IsDescripcionGrande Then
                     ' Long product names are cut to the column width so the numeric columns stay
                     ' aligned.
-                    librillo.WriteLine(dt.Item("producto").Substring(0, tamano_descripcion).ToString.PadRight(tamano_descripcion) & " " & Format((dt.Item("cantidad")), "n").PadLeft(tamano_cantidades) & " " & Format(CDec(precio_unit), "n").PadLeft(tamano_precios) & " " & Format((precio_unit * dt.Item("cantidad")), "n").PadLeft(tamano_importe))
+                    librillo.WriteLine(dt.Item("producto").Substring(0, tamano_descripcion).ToString.PadRight(tamano_descripcion) & " " & Format((dt.Item("cantidad")), "n").PadLeft(tamano_cantidades) & " " & Format(precio_unit, "n").PadLeft(tamano_precios) & " " & Format((precio_unit * dt.Item("cantidad")), "n").PadLeft(tamano_importe))
                     total_productos = total_productos + dt.Item("cantidad")
                 Else
                     ' The line amount is recomputed from the discounted unit price rather than
                     ' read from importe_total.
-                    librillo.WriteLine(dt.Item("producto").ToString.PadRight(tamano_descripcion) & " " & Format((dt.Item("cantidad")), "n").PadLeft(tamano_cantidades) & " " & Format(CDec(precio_unit), "n").PadLeft(tamano_precios) & " " & Format((precio_unit * dt.Item("cantidad")), "n").PadLeft(tamano_importe))
+                    librillo.WriteLine(dt.Item("producto").ToString.PadRight(tamano_descripcion) & " " & Format((dt.Item("cantidad")), "n").PadLeft(tamano_cantidades) & " " & Format(precio_unit, "n").PadLeft(tamano_precios) & " " & Format((precio_unit * dt.Item("cantidad")), "n").PadLeft(tamano_importe))
                     total_productos = total_productos + dt.Item("cantidad")
                 End If
 
