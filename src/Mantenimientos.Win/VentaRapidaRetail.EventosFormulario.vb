@@ -347,7 +347,7 @@ Partial Public Class VentaRapidaRetail
                     Exit For
                 End If
             Next
-            Actualizar(CStr(elegido))
+            Actualizar(elegido)
             AddHandler GridView2.CellValueChanged, AddressOf GridView2_CellValueChanged
         End If
 
