@@ -619,7 +619,7 @@ Public Class Tran_Proforma_Concurso
 
         rpt = New Reportes.Win.RptCuadroComparativo()
         archivoRepx = My.Computer.FileSystem.GetTempFileName() & "_repx"
-        TBPlantillas = Plantilla_BL.Lista_CB(5011, "S")
+        TBPlantillas = Plantilla_BL.Lista_CB(ePlantilla.Cuadro_Comparativo, "S")
         ' Without a template, the report is not shown.
         If IsNothing(TBPlantillas) Or TBPlantillas.Rows.Count = 0 Then
             AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
