@@ -91,7 +91,7 @@ Partial Public Class Tran_Proforma_Edit
             Next
             rp.AcceptChanges()
 
-            TBPlantillas = Plantilla_BL.Lista_CB(5010, "S")
+            TBPlantillas = Plantilla_BL.Lista_CB(ePlantilla.Proforma, "S")
             ' The template is checked only after the dataset is built. A missing template still
             ' stops before any preview or file is made.
             If IsNothing(TBPlantillas) OrElse TBPlantillas.Rows.Count = 0 Then
