@@ -468,7 +468,7 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit
                 archivo_repx = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & "_repx"
 
                 ' The first row of the returned template list is the layout used.
-                TB_Plantilla = Plantilla_BL.Lista_CB(5013, "S")
+                TB_Plantilla = Plantilla_BL.Lista_CB(ePlantilla.Requerimientos, "S")
                 ' Without a template the preview is not opened.
                 If IsNothing(TB_Plantilla) OrElse TB_Plantilla.Rows.Count = 0 Then
                     AlertControl1.Show(Me, "Denegado", "Debe crear un plantilla para este documento antes de la impresión, no puede continaur.", "", My.Resources.problema)
