@@ -159,7 +159,7 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit_TRF
                 ' The stored template text is written to a temporary file so LoadLayout can read
                 ' it from disk, named at random in the temp folder.
                 Dim path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName()) & "_repx"
-                tbPlantilla = Plantilla_BL.Lista_CB(5013, "S")
+                tbPlantilla = Plantilla_BL.Lista_CB(ePlantilla.Requerimientos, "S")
                 ' Printing needs at least one template row for 5013 with "S". Only the first row's
                 ' archivo is used.
                 If IsNothing(tbPlantilla) Or tbPlantilla.Rows.Count = 0 Then
