@@ -79,7 +79,7 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
                 TB = Compra_Orden_BL.Listar_Todos_Detalles(0)
                 TB_Dist = Compra_Orden_BL.Listar_Todos_Detalles_Distribuciones(0, "")
                 chIncluyeIGV.EditValue = "N"
-                If General.CredencialSistema = 111 Then
+                If General.CredencialSistema = General.eCredencial.Talratro Then
                     personaliza()
                 End If
             Else 'Edit
@@ -104,7 +104,7 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
                 ' For example, order 42 shows as "001-0000042".
                 Text = "Orden de Compra N° " + "001-" + BE.Numero_Orden.ToString("0000000")
                 TB = Compra_Orden_BL.Listar_Todos_Detalles(_Id_Registro)
-                If General.CredencialSistema = 111 Then
+                If General.CredencialSistema = General.eCredencial.Talratro Then
                     personaliza()
                     For Each fila As DataRow In TB.Rows
                         Dim cajas As Decimal = 0
@@ -267,7 +267,7 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
                     nueva_fila("abreviado") = frm.cboAlmacen.Tabla.Rows(0)("abreviado")
                     nueva_fila("fecha_entrega") = frm.Fecha_entrega
                     nueva_fila("centro_costo") = txtCentroCosto.EditValue
-                    If General.CredencialSistema = 111 Then
+                    If General.CredencialSistema = General.eCredencial.Talratro Then
                         nueva_fila("cajas") = 0
                         nueva_fila("botellas") = 0
                     End If
@@ -303,7 +303,7 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
             ' zero price also leaves importe_total untouched.
             If Not IsDBNull(fila.Item("precio_unitario")) Then
                 If fila.Item("precio_unitario") > 0 Then
-                    If General.CredencialSistema = 111 Then
+                    If General.CredencialSistema = General.eCredencial.Talratro Then
                         Dim equivalencia As Decimal = fila.Item("precio_unitario")
                         TBPresentaciones = Unidad_Medida_BL.ListaDetalles(fila.Item("codigo_unimed"))
                         If TBPresentaciones.Rows.Count > 0 Then
