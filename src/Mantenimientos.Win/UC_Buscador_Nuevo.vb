@@ -206,7 +206,7 @@ Public Class UC_Buscador_Nuevo
             'Ejecuta la carga de datos.
             If Busqueda_Directa Then
                 Cadena = Replace(Cadena, "'", "''")
-                If Me.TipoBusqueda = 5 Then
+                If Me.TipoBusqueda = eBusqueda_Nuevo.Productos_Venta Then
                     TB = Busqueda_Nuevo_BL.Listar("", IIf(_Filtro = "" Or _Filtro Is Nothing, "a." & BE.ValueMember & "='" & Cadena & "'", _Filtro & " AND a." & BE.ValueMember & "='" & Cadena & "'") _
                                                         , _TipoBusqueda, _Flag_Sede_Central, _Flag_Masivo)
                 ElseIf Me.TipoBusqueda = eBusqueda_Nuevo.Clientes Then
