@@ -261,9 +261,7 @@ Public Class ValesConsumoAutomaticosEdit
     End Sub
     Function validar() As Boolean
 
-        Dim rpta As Boolean = False
-
-        Return rpta
+        Return False
 
     End Function
     Sub guardar()
