@@ -97,8 +97,7 @@ Public Class ValesConsumoMotivoEdit
     End Sub
 
     Public Function validar() As Boolean
-        Dim val As Boolean = False
-        Return val
+        Return False
     End Function
 
     Public Sub guardar()
