@@ -269,9 +269,7 @@ Partial Public Class VentaRapidaRetailEC
     Private Function SortedDataTable(ByVal dt As DataTable, ByVal criterio As String) As DataTable
         Dim dataView = New DataView(dt)
         dataView.Sort = criterio
-        Dim table = dataView.ToTable()
-
-        Return table
+        Return dataView.ToTable()
 
     End Function
 
