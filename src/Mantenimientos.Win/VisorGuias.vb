@@ -147,9 +147,7 @@ Public Class VisorGuias
 
     ' Validaciones de Objetos y Guardar
     Public Function validar() As Boolean
-        Dim estado As Boolean = False
-
-        Return estado
+        Return False
     End Function
 
     Public Sub guardar()
