@@ -259,13 +259,13 @@ Partial Public Class Tran_Orden_Compra_Edit
     Public Function Validar_Lista_Detalle() As Boolean
         Dim retorno As Boolean = True
         Dim cantidad2 As Integer = 0
-        Dim nuevaCantida As Integer = 0
+        Dim cantidadPedida As Integer = 0
         Dim cantidadDistribuida As Integer = 0
         Dim dros As DataRow()
 
         For Each row As DataRow In TB.Rows
             cantidad2 = row.Item("cantidad")
-            nuevaCantida += cantidad2
+            cantidadPedida += cantidad2
 
             ' Distribution rows are matched to detail rows by sku equal to codigo_producto.
             dros = TB_DistTRF.Select("sku='" & row.Item("codigo_producto") & "'")
@@ -282,7 +282,7 @@ Partial Public Class Tran_Orden_Compra_Edit
 
         Next
 
-        If nuevaCantida <> cantidadDistribuida Then
+        If cantidadPedida <> cantidadDistribuida Then
             retorno = False
         End If
 
@@ -337,7 +337,7 @@ Partial Public Class Tran_Orden_Compra_Edit
         'total ocd
         'cant tran
         Dim cantidad2 As Integer = 0
-        Dim nuevaCantida As Integer = 0
+        Dim cantidadPedida As Integer = 0
         Dim cantidadDistribuida As Integer = 0
 
 
@@ -356,7 +356,7 @@ Partial Public Class Tran_Orden_Compra_Edit
 
         For Each r In q
             cantidad2 = r.cantidad
-            nuevaCantida += cantidad2
+            cantidadPedida += cantidad2
             For Each r2 In q2.Where(Function(x) x.idalmacen_origen = r.idalmacen)
                 cantidad2 -= r2.cantidad
 
