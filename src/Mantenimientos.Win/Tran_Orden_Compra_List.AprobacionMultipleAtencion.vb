@@ -7,9 +7,9 @@ Partial Public Class Tran_Orden_Compra_List
 
     Private Sub btnCerrarOC_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCerrarOC.ItemClick
 
-        Dim EsUsuarioCreador As Boolean = seguridad()
+        Dim accesoDenegado As Boolean = seguridad()
 
-        If EsUsuarioCreador Then
+        If accesoDenegado Then
             AlertControl1.Show(Me, "Proceso denegado", "Opción permitida solo para el usuario creador.", "", My.Resources.problema)
             Return
         End If
@@ -112,9 +112,9 @@ Partial Public Class Tran_Orden_Compra_List
 
     Private Sub btnAtendido_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
 
-        Dim EsUsuarioCreador As Boolean = seguridad()
+        Dim accesoDenegado As Boolean = seguridad()
 
-        If EsUsuarioCreador Then
+        If accesoDenegado Then
             AlertControl1.Show(Me, "Proceso denegado", "Opción permitida solo para el usuario creador.", "", My.Resources.problema)
             Return
         End If
@@ -151,9 +151,9 @@ Partial Public Class Tran_Orden_Compra_List
 
     Private Sub btnAtenderOC_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnAtenderOC.ItemClick
 
-        Dim EsUsuarioCreador As Boolean = seguridad()
+        Dim accesoDenegado As Boolean = seguridad()
 
-        If EsUsuarioCreador Then
+        If accesoDenegado Then
             AlertControl1.Show(Me, "Proceso denegado", "Opción permitida solo para el usuario creador.", "", My.Resources.problema)
             Return
         End If
@@ -218,9 +218,9 @@ Partial Public Class Tran_Orden_Compra_List
 
     Private Sub btnRetornarPendienteEntrega_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRetornarPendienteEntrega.ItemClick
 
-        Dim EsUsuarioCreador As Boolean = seguridad()
+        Dim accesoDenegado As Boolean = seguridad()
 
-        If EsUsuarioCreador Then
+        If accesoDenegado Then
             AlertControl1.Show(Me, "Proceso denegado", "Opción permitida solo para el usuario creador.", "", My.Resources.problema)
             Return
         End If
