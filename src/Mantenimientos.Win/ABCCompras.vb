@@ -200,7 +200,7 @@ Public Class ABCCompras
     Public Sub Exportar()
         Dim Archivo_a_Exportar As String
         ' Process.Start opens the file with whatever program is associated with .xls files.
-        Archivo_a_Exportar = My.Computer.FileSystem.GetTempFileName.ToString + "_Ranking_Productos.xls"
+        Archivo_a_Exportar = My.Computer.FileSystem.GetTempFileName + "_Ranking_Productos.xls"
         gvProductos.ExportToXls(Archivo_a_Exportar)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         Process.Start(Archivo_a_Exportar)

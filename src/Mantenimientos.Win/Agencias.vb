@@ -116,7 +116,7 @@ Public Class Agencias
     Sub Exportar()
         ' The ".xls" ending lets Process.Start open the file with the program registered for that
         ' extension.
-        Dim fichero As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Agencias.xls"
+        Dim fichero As String = My.Computer.FileSystem.GetTempFileName & "_Agencias.xls"
         GridView1.ExportToXls(fichero)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(fichero)

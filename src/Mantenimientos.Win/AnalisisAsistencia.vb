@@ -141,7 +141,7 @@ Public Class AnalisisAsistencia
     Public Sub Exportar()
         ' The suffix gives the temporary file name an .xlsx extension, so the export goes to a new
         ' path.
-        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_RegAsistencia.xlsx"
+        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName & "_RegAsistencia.xlsx"
         Dim xlsx As New DevExpress.XtraPrinting.XlsxExportOptionsEx With {.ExportType = DevExpress.Export.ExportType.WYSIWYG}
         If XtraTabControl1.SelectedTabPageIndex = 0 Then GridView1.ExportToXlsx(Archivo)
 

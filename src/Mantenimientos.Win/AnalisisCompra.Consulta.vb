@@ -113,7 +113,7 @@ Partial Public Class AnalisisCompra
     Sub exportar()
         ' The unique temp name keeps repeated exports from overwriting each other. The suffix
         ' gives the file an .xlsx extension so it opens in Excel.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Analisis de Compras.xlsx"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName + "_Analisis de Compras.xlsx"
         Dim _options As New DevExpress.XtraPrinting.XlsxExportOptionsEx
         ' WYSIWYG writes the grid as it is laid out on screen, with its current arrangement and
         ' formatting.

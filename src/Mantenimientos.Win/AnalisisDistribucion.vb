@@ -246,7 +246,7 @@ Public Class AnalisisDistribucion
     Sub exportar()
         ' The suffix makes a new name beside the empty temp file. The export goes to that name,
         ' which is then opened with its associated program.
-        Dim sFile As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_Analisis de distribucion.xls"
+        Dim sFile As String = My.Computer.FileSystem.GetTempFileName() + "_Analisis de distribucion.xls"
 
         PivotGridControl1.ExportToXls(sFile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -108,7 +108,7 @@ Public Class AnalisisDistribucionComercial
         ' The suffix is appended to the temp file name, for example
         ' "tmp1A2.tmp_AnalisisVentas.xls". Process.Start then opens the file with whatever program
         ' is associated with .xls.
-        Dim tmpName As String = My.Computer.FileSystem.GetTempFileName.ToString()
+        Dim tmpName As String = My.Computer.FileSystem.GetTempFileName
         If IO.File.Exists(tmpName) Then IO.File.Delete(tmpName)
         Dim filename = tmpName & "_AnalisisVentas.xls"
         Me.PivotGridControl1.ExportToXls(filename)

@@ -50,7 +50,7 @@ Public Class AnalisisDistribucionOC
         Dim file As String
         ' GetTempFileName creates an empty .tmp file; appending "_datos.xls" gives a new path
         ' ending in .xls, so Process.Start opens it with the program tied to that extension.
-        file = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        file = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
 
         Me.gvPrincipal.ExportToXls(file)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -49,7 +49,7 @@ Public Class AnalisisDistribucionPorOC
     Sub exportar()
         ' GetTempFileName already creates an empty .tmp file. Adding the suffix makes a separate
         ' path, so the export writes a new file beside it.
-        Dim sTemp As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim sTemp As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvDetalle.ExportToXls(sTemp)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -141,7 +141,7 @@ Public Class AnalisisEncuesta
         Else
             ' GetTempFileName creates its own file, and the suffix makes a second, separate path.
             ' Process.Start opens that path with the application associated to its extension.
-            nombreArchivo = My.Computer.FileSystem.GetTempFileName.ToString & "_AnalisisEncuesta.xlsx"
+            nombreArchivo = My.Computer.FileSystem.GetTempFileName & "_AnalisisEncuesta.xlsx"
             PivotGridControl1.ExportToXlsx(nombreArchivo, xO2)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(nombreArchivo)

@@ -53,7 +53,7 @@ Public Class AnalisisEstadosSolicitudes
     Public Sub exportar()
         ' The temp name returned by GetTempFileName gets a suffix, so the export goes to a
         ' separate file next to it.
-        Dim temporal As String = My.Computer.FileSystem.GetTempFileName.ToString() & "_datos.xls"
+        Dim temporal As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(temporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(temporal)

@@ -102,7 +102,7 @@ Public Class AnalisisGastos
 
     Sub exportar()
         Dim temp As String =
-            My.Computer.FileSystem.GetTempFileName().ToString + "_Analisis de Compras.xls"
+            My.Computer.FileSystem.GetTempFileName() + "_Analisis de Compras.xls"
 
         Dim opts As DevExpress.XtraPrinting.XlsExportOptionsEx = New DevExpress.XtraPrinting.XlsExportOptionsEx()
         opts.ExportType = DevExpress.Export.ExportType.WYSIWYG

@@ -221,7 +221,7 @@ Public Class AnalisisLiquidacion
     Sub exportar()
         ' The suffix produces a new path next to the temp file, and that new path is the one
         ' written by ExportToXls.
-        Dim nombre_archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Analisis de distribucion.xls"
+        Dim nombre_archivo As String = My.Computer.FileSystem.GetTempFileName & "_Analisis de distribucion.xls"
         PivotGridControl1.ExportToXls(nombre_archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' The file opens in whatever application is associated with .xls.

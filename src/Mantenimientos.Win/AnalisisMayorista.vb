@@ -45,7 +45,7 @@ Public Class AnalisisMayorista
     Sub exportar()
         ' The .xlsx suffix lets Process.Start open the file with the program registered for Excel
         ' files.
-        Dim s As String = My.Computer.FileSystem.GetTempFileName.ToString + "_AnalisisMayorista.xlsx"
+        Dim s As String = My.Computer.FileSystem.GetTempFileName + "_AnalisisMayorista.xlsx"
         Dim options As New XlsxExportOptionsEx()
         options.ExportType = DevExpress.Export.ExportType.WYSIWYG
 

@@ -37,7 +37,7 @@ Public Class AnalisisMayoristaPed
     Public Sub exportar()
         ' GetTempFileName creates an empty file. The export is written to that name with the
         ' suffix added.
-        Dim filename As String = My.Computer.FileSystem.GetTempFileName().ToString & "_AnalisisMayorista.xlsx"
+        Dim filename As String = My.Computer.FileSystem.GetTempFileName() & "_AnalisisMayorista.xlsx"
         Dim options = New DevExpress.XtraPrinting.XlsxExportOptionsEx()
         options.ExportType = DevExpress.Export.ExportType.WYSIWYG
         PivotGridControl1.ExportToXlsx(filename, options)

@@ -287,7 +287,7 @@ Public Class AnalisisMovimientos
 
         Else
 
-            str = My.Computer.FileSystem.GetTempFileName.ToString & "_AnalisisMovimientos.xlsx"
+            str = My.Computer.FileSystem.GetTempFileName & "_AnalisisMovimientos.xlsx"
             PivotGridControl1.ExportToXlsx(str, optionsXlsxEx)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             ' The file opens in whatever application is associated with .xlsx.

@@ -138,7 +138,7 @@ Public Class AnalisisOD
     Public Sub Exportar()
         ' Appending to the temp name gives a new file, e.g. "x.tmp" becomes
         ' "x.tmp_Analisis_Ordenes_Desarrollo.xls".
-        Dim nomFile As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Analisis_Ordenes_Desarrollo.xls"
+        Dim nomFile As String = My.Computer.FileSystem.GetTempFileName() & "_Analisis_Ordenes_Desarrollo.xls"
         PivotGridControl1.ExportToXls(nomFile)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", Global.Mantenimientos.Win.My.Resources.Resources.ok)

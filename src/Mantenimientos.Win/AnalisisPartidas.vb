@@ -171,7 +171,7 @@ Public Class AnalisisPartidas
     Public Sub Exportar()
         ' A suffix is appended to the temp name, so the file written is different from the empty
         ' file GetTempFileName creates.
-        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_StockFecha_Productos.xls"
+        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName & "_StockFecha_Productos.xls"
         pgPartidas.ExportToXls(NombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(NombreArchivo)

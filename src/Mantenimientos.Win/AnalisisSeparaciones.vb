@@ -76,7 +76,7 @@ Public Class AnalisisSeparaciones
 
         ' The appended .xls suffix lets Process.Start open the file with the program registered
         ' for that extension.
-        Dim ruta As String = My.Computer.FileSystem.GetTempFileName().ToString + "_Partes_Entrada.xls"
+        Dim ruta As String = My.Computer.FileSystem.GetTempFileName() + "_Partes_Entrada.xls"
         PivotGridControl1.ExportToXls(ruta)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(ruta)

@@ -86,7 +86,7 @@ Public Class AnalisisStock
         Else
             ' GetTempFileName creates an empty .tmp file. The suffix appended to its path gives a
             ' separate file, for example "tmpAB12.tmp_Analisis_Stock.xlsx".
-            NombreArchivo = My.Computer.FileSystem.GetTempFileName().ToString & "_Analisis_Stock.xlsx"
+            NombreArchivo = My.Computer.FileSystem.GetTempFileName() & "_Analisis_Stock.xlsx"
             PivotGridControl1.ExportToXlsx(NombreArchivo, ExportXLsxOpts)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             ' This opens the file with whatever program Windows associates with .xlsx.

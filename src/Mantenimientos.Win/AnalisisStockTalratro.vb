@@ -207,7 +207,7 @@ Public Class AnalisisStockTalratro
         Dim nombre As String
         ' GetTempFileName creates an empty file; the suffix makes a separate path for the export
         ' beside it.
-        nombre = My.Computer.FileSystem.GetTempFileName.ToString & "_Analisis_Stock.xls"
+        nombre = My.Computer.FileSystem.GetTempFileName & "_Analisis_Stock.xls"
         BandedGridView1.ExportToXls(nombre)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.

@@ -94,7 +94,7 @@ Public Class AnalisisTRFDetallado
 
     Public Sub exportar()
         Dim archivoExcel As String
-        archivoExcel = My.Computer.FileSystem.GetTempFileName().ToString & "_datos.xlsx"
+        archivoExcel = My.Computer.FileSystem.GetTempFileName() & "_datos.xlsx"
 
         gvPrincipal.ExportToXlsx(archivoExcel)
 

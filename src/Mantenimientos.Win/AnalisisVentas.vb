@@ -222,7 +222,7 @@ Partial Public Class AnalisisVentas
         options.TextExportMode = DevExpress.XtraPrinting.TextExportMode.Value
         options.AllowCellMerge = DevExpress.Utils.DefaultBoolean.False
         options.AllowGrouping = DevExpress.Utils.DefaultBoolean.False
-        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName.ToString & "_AnalisisVentas.xlsx"
+        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName & "_AnalisisVentas.xlsx"
         PivotGridControl1.ExportToXlsx(_fileName, options)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -68,13 +68,13 @@ Public Class AuditoriaCosto
         ' GetTempFileName creates a unique temp file, and the suffix makes a new path beside it,
         ' so repeated exports never overwrite each other. Process.Start then opens the file with
         ' whatever program is associated with .xls.
-        Dim pat As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datosCab.xls"
+        Dim pat As String = My.Computer.FileSystem.GetTempFileName & "_datosCab.xls"
         gvPrincipal.ExportToXls(pat)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(pat)
     End Sub
     Public Sub exportarDet()
-        Dim path As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datosDet.xls"
+        Dim path As String = My.Computer.FileSystem.GetTempFileName & "_datosDet.xls"
         gvDetalle.ExportToXls(path)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(path)

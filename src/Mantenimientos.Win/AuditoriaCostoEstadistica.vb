@@ -39,7 +39,7 @@ Public Class AuditoriaCostoEstadistica
     Public Sub exportar()
 
         'Exportar a XLS con Devexpress
-        Dim vRutaTemp As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datosCab.xls"
+        Dim vRutaTemp As String = My.Computer.FileSystem.GetTempFileName & "_datosCab.xls"
         gvPrincipal.ExportToXls(vRutaTemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(vRutaTemp)
@@ -47,7 +47,7 @@ Public Class AuditoriaCostoEstadistica
 
     Public Sub exportarDet()
         'Exportar a XLS con Devexpress
-        Dim vRutaTemp As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datosDet.xls"
+        Dim vRutaTemp As String = My.Computer.FileSystem.GetTempFileName & "_datosDet.xls"
         gvDetalle.ExportToXls(vRutaTemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(vRutaTemp)

@@ -87,7 +87,7 @@ Public Class AuditoriaTransferencias
     Public Sub exportar()
         ' The suffix gives the export its own file next to the temp file, and Process.Start opens
         ' it with whatever program is registered for .xls.
-        Dim root As String = My.Computer.FileSystem.GetTempFileName().ToString()
+        Dim root As String = My.Computer.FileSystem.GetTempFileName()
         Dim path = root & "_datos.xls"
 
         gvPrincipal.ExportToXls(path)

@@ -100,7 +100,7 @@ Partial Public Class AvanceMeta
             gvPrincipal.ExportToXls(ConfigurationManager.AppSettings("ruta_xls") & temp)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", temp), "OK", My.Resources.ok)
         Else
-            Dim temp As String = My.Computer.FileSystem.GetTempFileName().ToString + "_datos.xls"
+            Dim temp As String = My.Computer.FileSystem.GetTempFileName() + "_datos.xls"
             gvPrincipal.ExportToXls(temp)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             ' The file opens in whatever program is associated with .xls.

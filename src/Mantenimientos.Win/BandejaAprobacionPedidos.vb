@@ -334,7 +334,7 @@ Public Class BandejaAprobacionPedidos
 
         ' The suffix is appended to the temp file's name, so the export writes a separate file
         ' next to the empty one GetTempFileName creates.
-        Dim FILE_NAME As String = My.Computer.FileSystem.GetTempFileName().ToString + "_Productos.xls"
+        Dim FILE_NAME As String = My.Computer.FileSystem.GetTempFileName() + "_Productos.xls"
         Me.gvCabecera.ExportToXls(FILE_NAME)
 
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

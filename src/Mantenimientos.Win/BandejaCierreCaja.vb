@@ -290,7 +290,7 @@ Public Class BandejaCierreCaja
         Dim exportarExcel2010 As New DevExpress.XtraPrinting.XlsxExportOptionsEx
         exportarExcel.ExportType = DevExpress.Export.ExportType.WYSIWYG
         exportarExcel2010.ExportType = DevExpress.Export.ExportType.WYSIWYG
-        Dim rutayNombre As String = My.Computer.FileSystem.GetTempFileName.ToString + "_BandejaCierreCaja_.xlsx"
+        Dim rutayNombre As String = My.Computer.FileSystem.GetTempFileName + "_BandejaCierreCaja_.xlsx"
         GridControl1.ExportToXlsx(rutayNombre, exportarExcel2010)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(rutayNombre)

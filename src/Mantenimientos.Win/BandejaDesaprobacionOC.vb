@@ -237,7 +237,7 @@ Public Class BandejaDesaprobacionOC
     Public Sub Exportar()
         ' GetTempFileName returns a unique temp path, and the suffix makes the final name end in
         ' ".xls" so Process.Start opens it with the associated program.
-        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xls"
+        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName & "_Productos.xls"
         gvCabecera.ExportToXls(Archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(Archivo)

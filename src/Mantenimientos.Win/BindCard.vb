@@ -96,7 +96,7 @@ Public Class BindCard
         If GridControl1.Visible Then
             ' GetTempFileName creates an empty file. The suffix makes a different path, which
             ' receives the export and is opened with its associated application.
-            Dim path As String = My.Computer.FileSystem.GetTempFileName.ToString + "_StockFecha_Productos.xls"
+            Dim path As String = My.Computer.FileSystem.GetTempFileName + "_StockFecha_Productos.xls"
             GridView1.ExportToXls(path)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Process.Start(path)

@@ -88,7 +88,7 @@ Public Class BloqueoAlmacenes
         Dim directoritotemp As String
         ' The suffix is added to the temp file name. For example, tmp1A2.tmp becomes
         ' tmp1A2.tmp_datos.xls, which is then opened with the program associated with .xls files.
-        directoritotemp = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        directoritotemp = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(directoritotemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(directoritotemp)

@@ -89,7 +89,7 @@ Public Class BloqueosMacAddress
         Dim archivo As String
         ' The suffix gives the file an .xls extension, so Process.Start opens it with whatever
         ' program handles that type.
-        archivo = My.Computer.FileSystem.GetTempFileName().ToString & "_datos.xls"
+        archivo = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(archivo)

@@ -187,7 +187,7 @@ Public Class BusquedaAvanzada
     Public Sub Exportar()
         ' GetTempFileName creates an empty temp file. The suffix gives a separate name beside it,
         ' for example "tmp1A.tmp_Productos.xls".
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName & "_Productos.xls"
         gvProductos.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(archivo)

@@ -182,7 +182,7 @@ Public Class Caracteristicas
         ' Appending the suffix to the temp name gives a path ending in .xls, for example
         ' "tmp3F2A.tmp_Caracteristicas.xls". The shell can then open it with the program
         ' registered for .xls.
-        Dim temp As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Caracteristicas.xls"
+        Dim temp As String = My.Computer.FileSystem.GetTempFileName() & "_Caracteristicas.xls"
         ' Only the items grid is exported, whichever tab is showing.
         Me.gcItems.ExportToXls(temp)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)

@@ -4,7 +4,7 @@ Imports TelviZo.BusinessLogic
 Partial Public Class CierreCaja
 
     Sub Exportar()
-        Dim fichero As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Cierre_Caja.xls"
+        Dim fichero As String = My.Computer.FileSystem.GetTempFileName & "_Cierre_Caja.xls"
         GridView2.ExportToXls(fichero)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(fichero)

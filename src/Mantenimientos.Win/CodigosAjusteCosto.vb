@@ -18,7 +18,7 @@ Public Class CodigosAjusteCosto
     Public Sub exportar()
         ' The suffix gives the export its own .xls file, so Process.Start opens it with the
         ' program registered for that extension.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
         gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(archivo)

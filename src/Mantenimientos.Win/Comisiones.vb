@@ -215,7 +215,7 @@ Public Class Comisiones
     Sub exportar()
         ' GetTempFileName creates an empty file, and the export writes to a new path built from
         ' that name. Spaces in the vendor name become hyphens and asterisks are dropped.
-        Dim _filename As String = My.Computer.FileSystem.GetTempFileName().ToString & "_comision_" & Replace(Replace(cboVendedor.Descripcion, " ", "-"), "*", "") & ".xls"
+        Dim _filename As String = My.Computer.FileSystem.GetTempFileName() & "_comision_" & Replace(Replace(cboVendedor.Descripcion, " ", "-"), "*", "") & ".xls"
         gcComisiones.ExportToXls(_filename)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "", My.Resources.ok)
         Process.Start(_filename)

@@ -178,7 +178,7 @@ Partial Public Class Comodato
     Public Sub Exportar()
         ' GetTempFileName creates an empty .tmp file, and the suffix gives a separate path beside
         ' it, e.g. tmpAB12.tmp_Guia_Remision.xls. The .tmp file is left in place.
-        Dim sRutaTemp As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Guia_Remision.xls"
+        Dim sRutaTemp As String = My.Computer.FileSystem.GetTempFileName() & "_Guia_Remision.xls"
         GridView1.ExportToXls(sRutaTemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever application Windows associates with .xls.

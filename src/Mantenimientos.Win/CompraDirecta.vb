@@ -82,7 +82,7 @@ Public Class CompraDirecta
 
         ' The temporary file name makes the path unique. The .xls suffix lets Process.Start open
         ' the file in the program associated with that extension.
-        Dim _Tempfile As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Compra_Directa.xls"
+        Dim _Tempfile As String = My.Computer.FileSystem.GetTempFileName() & "_Compra_Directa.xls"
         gvSolicitudes.ExportToXls(_Tempfile)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -35,7 +35,7 @@ Partial Public Class ComprasPorFamilia
     End Sub
 
     Sub exportar()
-        Dim file As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim file As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(file)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(file)

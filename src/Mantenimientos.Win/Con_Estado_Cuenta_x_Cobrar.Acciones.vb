@@ -29,7 +29,7 @@ Partial Public Class Con_Estado_Cuenta_x_Cobrar
 
     Sub Exportar()
         Dim url As String
-        url = My.Computer.FileSystem.GetTempFileName.ToString() + "_Estado_Cuenta_x_Cobrar.xls"
+        url = My.Computer.FileSystem.GetTempFileName + "_Estado_Cuenta_x_Cobrar.xls"
         BandedGridView1.ExportToXls(url)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(url)

@@ -163,7 +163,7 @@ Public Class Con_Movimiento_Cuenta_Banco
         Else
             ' GetTempFileName creates an empty file. The suffix makes a different path, and that
             ' path is the one written and opened.
-            _filename = My.Computer.FileSystem.GetTempFileName.ToString & "_Movimientos_Caja_Banco.xls"
+            _filename = My.Computer.FileSystem.GetTempFileName & "_Movimientos_Caja_Banco.xls"
             GridView1.ExportToXls(_filename)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Process.Start(_filename)

@@ -64,7 +64,7 @@ Public Class ConceptosImportaciones
         Dim cTotal As String
         ' GetTempFileName creates an empty .tmp file. The export goes to a new name built from it,
         ' for example tmpA1.tmp_datos.xls.
-        cTotal = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        cTotal = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         Me.gvPrincipal.ExportToXls(cTotal)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.

@@ -49,7 +49,7 @@ Public Class Conductor
 
         ' GetTempFileName creates an empty file; the export goes to another path built by
         ' appending the suffix, e.g. tmp1A.tmp becomes tmp1A.tmp_datos.xls.
-        archivo = My.Computer.FileSystem.GetTempFileName().ToString & "_datos.xls"
+        archivo = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program handles .xls.

@@ -128,7 +128,7 @@ Public Class ConfiguracionConsignaciones
         Dim archivo As String
         ' The export path is the temp file name with a suffix appended, so each export writes a
         ' new file, e.g. "tmp1A.tmp_ConfiguracionConsignaciones.xls".
-        archivo = My.Computer.FileSystem.GetTempFileName.ToString + "_ConfiguracionConsignaciones.xls"
+        archivo = My.Computer.FileSystem.GetTempFileName + "_ConfiguracionConsignaciones.xls"
         GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel" _
              , "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica" _

@@ -207,7 +207,7 @@ Partial Public Class ConsignacionEdit
         ' GetTempFileName creates an empty file, and the suffix makes a second name beside it. For
         ' example, "tmp5.tmp" becomes "tmp5.tmp_Doc_Venta.xls". The export writes to that second
         ' name, and the empty file stays in the temp folder.
-        NombreArc = My.Computer.FileSystem.GetTempFileName.ToString & "_Doc_Venta.xls"
+        NombreArc = My.Computer.FileSystem.GetTempFileName & "_Doc_Venta.xls"
 
         gvPrincipal.ExportToXls(NombreArc)
 

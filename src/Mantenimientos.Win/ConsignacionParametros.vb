@@ -66,7 +66,7 @@ Public Class ConsignacionParametros
         ' GetTempFileName creates an empty .tmp file. The export is written next to it under that
         ' name plus "_datos.xls", for example "tmp1A.tmp_datos.xls". Each export leaves both files
         ' in the temp folder.
-        Dim nombreArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        Dim nombreArchivo As String = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
         gvPrincipal.ExportToXls(nombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, " & _
                            "elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

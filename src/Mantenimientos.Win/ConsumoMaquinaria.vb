@@ -35,7 +35,7 @@ Public Class ConsumoMaquinaria
     End Sub
     Public Sub Exportar()
         ' Gives a name like "tmp1A.tmp_Productos.xls".
-        Dim nombre_archivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Productos.xls"
+        Dim nombre_archivo As String = My.Computer.FileSystem.GetTempFileName + "_Productos.xls"
         PivotGridControl1.ExportToXls(nombre_archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program handles .xls.

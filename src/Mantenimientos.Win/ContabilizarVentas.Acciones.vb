@@ -51,7 +51,7 @@ Partial Public Class ContabilizarVentas
     Public Sub exportar()
         Dim x As String
         ' The suffix gives the export its own file name next to the empty temp file.
-        x = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        x = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
 
         gvPrincipal.ExportToXls(x)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

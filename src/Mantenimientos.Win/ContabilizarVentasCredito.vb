@@ -90,7 +90,7 @@ Public Class ContabilizarVentasCredito
         ' GetTempFileName creates a unique empty file. The suffix gives the export its own path
         ' with an .xls extension, so Process.Start opens it in the program registered for that
         ' extension.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_datos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me,
                    "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

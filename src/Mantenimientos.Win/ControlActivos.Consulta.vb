@@ -185,7 +185,7 @@ Partial Public Class ControlActivos
         ' GetTempFileName creates an empty .tmp file. The suffix makes a separate name beside it,
         ' for example "X.tmp" becomes "X.tmp_Guia_Remision.xls", which is then opened with the
         ' program associated with .xls.
-        NombreArchivoXls = My.Computer.FileSystem.GetTempFileName.ToString + "_Guia_Remision.xls"
+        NombreArchivoXls = My.Computer.FileSystem.GetTempFileName + "_Guia_Remision.xls"
         Me.GridView1.ExportToXls(NombreArchivoXls)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(NombreArchivoXls)

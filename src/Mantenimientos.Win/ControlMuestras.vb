@@ -98,7 +98,7 @@ Public Class ControlMuestras
         Dim nomFile As String
         ' The suffix gives a new path beside the file GetTempFileName creates, so each export gets
         ' its own name.
-        nomFile = My.Computer.FileSystem.GetTempFileName().ToString & "_datos.xls"
+        nomFile = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         gvPrincipal.ExportToXls(nomFile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(nomFile)

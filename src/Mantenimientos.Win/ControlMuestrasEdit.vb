@@ -138,7 +138,7 @@ Public Class ControlMuestrasEdit
 
     Public Sub exportar()
         ' The name is built from a fresh temp file name, so each export gets its own path.
-        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(NombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.

@@ -137,7 +137,7 @@ Public Class CorteInventario
         Dim archivo As String
         ' GetTempFileName creates an empty .tmp file. The suffix makes a new name beside it, e.g.
         ' "tmp1A2B.tmp_Corte_Inventario.xls".
-        archivo = My.Computer.FileSystem.GetTempFileName.ToString & "_Corte_Inventario.xls"
+        archivo = My.Computer.FileSystem.GetTempFileName & "_Corte_Inventario.xls"
         Me.gvDocumentos.ExportToXls(archivo)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.

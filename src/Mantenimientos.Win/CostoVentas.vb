@@ -70,7 +70,7 @@ Public Class CostoVentas
     Sub exportar()
         ' GetTempFileName creates an empty file. The suffixed path is a second file, and both stay
         ' in the temp folder.
-        Dim archivo_temporal As String = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        Dim archivo_temporal As String = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
 
         gvPrincipal.ExportToXls(archivo_temporal)
 

@@ -72,7 +72,7 @@ Public Class CriteriosExterior
     Public Sub exportar()
         ' The suffix makes a separate .xls path beside the empty temp file that GetTempFileName
         ' creates.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString & "_datos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows associates with .xls.

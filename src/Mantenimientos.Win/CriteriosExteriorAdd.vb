@@ -72,7 +72,7 @@ Public Class CriteriosExteriorAdd
     Public Sub exportar()
         ' GetTempFileName creates an empty file; the suffix gives a separate path, so the export
         ' goes to a new file beside it.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_datos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName() + "_datos.xls"
         gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         Process.Start(archivo)

@@ -99,7 +99,7 @@ Public Class CruceSaldosTorbetor
     Sub exportar()
         ' The suffix gives the file an .xls extension, so Process.Start opens it with the program
         ' associated with that type.
-        Dim path As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim path As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         ' This exports the run list. Button1 exports the detail grid.
         gvPrincipal.ExportToXls(path)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
@@ -238,7 +238,7 @@ Public Class CruceSaldosTorbetor
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim path As String = My.Computer.FileSystem.GetTempFileName.ToString & "_CruceDeSaldos.xls"
+        Dim path As String = My.Computer.FileSystem.GetTempFileName & "_CruceDeSaldos.xls"
         gvDetalle.ExportToXls(path)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(path)

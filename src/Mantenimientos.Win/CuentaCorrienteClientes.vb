@@ -84,7 +84,7 @@ Public Class CuentaCorrienteClientes
     Public Sub exportar()
         ' The suffix gives the export its own .xls path, so Process.Start opens it with the
         ' program associated with that extension.
-        Dim tmp = My.Computer.FileSystem.GetTempFileName().ToString
+        Dim tmp = My.Computer.FileSystem.GetTempFileName()
         Dim file = tmp + "_cuenta_corriente.xls"
         My.Computer.FileSystem.DeleteFile(tmp)
         gcCuentaCorriente.ExportToXls(file)

@@ -90,7 +90,7 @@ Public Class CuentaCorrienteVendedores
     Sub exportar()
         ' The suffix is added after the temp name, so the exported file is a new file beside the
         ' empty one GetTempFileName creates.
-        Dim nombreArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_cuenta_corriente.xls"
+        Dim nombreArchivo As String = My.Computer.FileSystem.GetTempFileName & "_cuenta_corriente.xls"
         gcCuentas.ExportToXls(nombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(nombreArchivo)

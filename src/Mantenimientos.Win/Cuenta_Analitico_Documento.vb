@@ -222,7 +222,7 @@ Public Class Cuenta_Analitico_Documento
     Public Sub Exportar()
         ' GetTempFileName creates its own .tmp file; adding the suffix gives a new .xls path,
         ' which is then opened with the program Windows associates with that extension.
-        Dim filename As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Analitico_Detallado_Cuenta_Documento.xls"
+        Dim filename As String = My.Computer.FileSystem.GetTempFileName + "_Analitico_Detallado_Cuenta_Documento.xls"
         GridView2.ExportToXls(filename)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(filename)

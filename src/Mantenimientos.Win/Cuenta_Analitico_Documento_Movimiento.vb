@@ -157,7 +157,7 @@ Public Class Cuenta_Analitico_Documento_Movimiento
         Dim NameFileTemp As String
 
         ' The .xls suffix lets Process.Start open the file with its associated program.
-        NameFileTemp = My.Computer.FileSystem.GetTempFileName.ToString & "_Analitico_Detallado_Movimiento_Cuenta_Documento.xls"
+        NameFileTemp = My.Computer.FileSystem.GetTempFileName & "_Analitico_Detallado_Movimiento_Cuenta_Documento.xls"
 
         GridView2.ExportToXls(NameFileTemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -196,7 +196,7 @@ Partial Public Class DMAnalisisXcanal
             ' GetTempFileName creates an empty .tmp file. The appended suffix gives a different
             ' path with an .xlsx extension, so Process.Start can open it in the associated
             ' application.
-            Dim salida As String = My.Computer.FileSystem.GetTempFileName.ToString + "_AnalisisVentas.xlsx"
+            Dim salida As String = My.Computer.FileSystem.GetTempFileName + "_AnalisisVentas.xlsx"
 
             PivotGridControl1.ExportToXlsx(salida, opcionesExportarXLSX)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

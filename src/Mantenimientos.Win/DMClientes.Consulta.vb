@@ -215,7 +215,7 @@ Partial Public Class DMClientes
         options.TextExportMode = TextExportMode.Value
         options.AllowCellMerge = DefaultBoolean.False
         options.AllowGrouping = DefaultBoolean.False
-        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName.ToString & "_DMClientes.xlsx"
+        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName & "_DMClientes.xlsx"
         PivotGridControl1.ExportToXlsx(_fileName, options)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
@@ -224,7 +224,7 @@ Partial Public Class DMClientes
 
     Public Sub ExportarTXT()
 
-        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName.ToString & "_DMClientes.txt"
+        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName & "_DMClientes.txt"
         PivotGridControl1.ExportToText(_fileName)
 
         AlertControl1.Show(Me, "Exportar a TXT", "Archivo TXT creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -177,7 +177,7 @@ Partial Public Class DMMovimientos
             PivotGridControl1.ExportToXlsx(ConfigurationManager.AppSettings("ruta_xlsx") & rutaArchivo, options)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", rutaArchivo), "OK", My.Resources.ok)
         Else
-            rutaArchivo = My.Computer.FileSystem.GetTempFileName().ToString() & "_AnalisisMovimientos.xlsx"
+            rutaArchivo = My.Computer.FileSystem.GetTempFileName() & "_AnalisisMovimientos.xlsx"
             PivotGridControl1.ExportToXlsx(rutaArchivo, options)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Process.Start(rutaArchivo)

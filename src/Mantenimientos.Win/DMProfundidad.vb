@@ -215,7 +215,7 @@ Partial Public Class DMProfundidad
         Dim options As New DevExpress.XtraPrinting.XlsxExportOptionsEx()
         options.ExportType = DevExpress.Export.ExportType.WYSIWYG
         options.TextExportMode = DevExpress.XtraPrinting.TextExportMode.Value
-        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName.ToString & "_DMProfundidad.xlsx"
+        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName & "_DMProfundidad.xlsx"
         PivotGridControl1.ExportToXlsx(_fileName, options)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(_fileName)

@@ -76,7 +76,7 @@ Partial Public Class DMVentasEdit
     Sub exportar()
         ' The export path is the temp file name plus "_DMVentas.xlsx", so each export writes a new
         ' file in the Windows temp directory.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_DMVentas.xlsx"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName & "_DMVentas.xlsx"
         gvPrincipal.ExportToXlsx(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the exported file with whatever program is associated with .xlsx on this machine.

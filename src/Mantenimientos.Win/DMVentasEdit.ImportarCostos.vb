@@ -113,7 +113,7 @@ Partial Public Class DMVentasEdit
     Private Sub btnExportar2_Click(sender As Object, e As EventArgs) Handles btnExportar2.Click
         ' GetTempFileName creates an empty temp file. Appending the suffix gives a different path,
         ' so that file stays behind and the export goes to a new name.
-        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName().ToString & "_CostosPromedios.xlsx"
+        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName() & "_CostosPromedios.xlsx"
         gvCostosPromedios.ExportToXlsx(NombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows associates with the extension.
@@ -170,7 +170,7 @@ Partial Public Class DMVentasEdit
 
     Private Sub btnExportarMin_Click(sender As Object, e As EventArgs) Handles btnExportarMin.Click
         ' The .xls extension matches ExportToXls; the other export uses .xlsx with ExportToXlsx.
-        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName().ToString & "_CostosMinimos.xls"
+        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName() & "_CostosMinimos.xls"
         gcCostoMin.ExportToXls(NombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(NombreArchivo)

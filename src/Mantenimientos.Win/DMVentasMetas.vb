@@ -101,7 +101,7 @@ Public Class DMVentasMetas
         Else
             ' The .xlsx ending lets Process.Start open the file with the program registered for
             ' that extension.
-            nomArchivo = My.Computer.FileSystem.GetTempFileName().ToString & "_AnalisisVentasMetas.xlsx"
+            nomArchivo = My.Computer.FileSystem.GetTempFileName() & "_AnalisisVentasMetas.xlsx"
 
             gcPrincipal.ExportToXlsx(nomArchivo, options)
 

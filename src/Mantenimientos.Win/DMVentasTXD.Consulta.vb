@@ -168,7 +168,7 @@ Partial Public Class DMVentasTXD
             PivotGridControl1.ExportToXlsx(Configuration.ConfigurationManager.AppSettings("ruta_xls") + FileName)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", FileName), "OK", My.Resources.ok)
         Else
-            FileName = My.Computer.FileSystem.GetTempFileName.ToString + "_AnalisisVentas_TxD.xlsx"
+            FileName = My.Computer.FileSystem.GetTempFileName + "_AnalisisVentas_TxD.xlsx"
             PivotGridControl1.ExportToXlsx(FileName, xlsxOptions)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
 

@@ -39,7 +39,7 @@ Public Class DMVentasTXD_B2B
         Dim str As String
         ' The suffix gives the file an .xlsx extension, so Process.Start opens it with the
         ' associated spreadsheet program.
-        str = My.Computer.FileSystem.GetTempFileName().ToString + "_DMVentasB2B.xlsx"
+        str = My.Computer.FileSystem.GetTempFileName() + "_DMVentasB2B.xlsx"
         Me.gvPrincipal.ExportToXlsx(str)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(str)
@@ -257,7 +257,7 @@ Public Class DMVentasTXD_B2B
 
     Private Sub btnExportar2_Click(sender As System.Object, e As System.EventArgs)
         Dim str As String
-        str = My.Computer.FileSystem.GetTempFileName().ToString + "_TXD_B2B.xlsx"
+        str = My.Computer.FileSystem.GetTempFileName() + "_TXD_B2B.xlsx"
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(str)
     End Sub

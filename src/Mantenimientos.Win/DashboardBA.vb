@@ -138,16 +138,16 @@ Public Class DashboardBA
         Dim file As String
         ' The suffix makes a new path next to the empty file GetTempFileName creates. Each view
         ' gets its own .xls, opened in turn by its associated program.
-        file = My.Computer.FileSystem.GetTempFileName.ToString & "_nro_pares_por_faseBA.xls"
+        file = My.Computer.FileSystem.GetTempFileName & "_nro_pares_por_faseBA.xls"
         pgcNroPadresFase.ExportToXls(file)
         Process.Start(file)
-        file = My.Computer.FileSystem.GetTempFileName.ToString & "_seguimientoBA.xls"
+        file = My.Computer.FileSystem.GetTempFileName & "_seguimientoBA.xls"
         gvSeguimiento.ExportToXls(file)
         Process.Start(file)
-        file = My.Computer.FileSystem.GetTempFileName.ToString & "_presupuestoBA.xls"
+        file = My.Computer.FileSystem.GetTempFileName & "_presupuestoBA.xls"
         gvPresupuesto.ExportToXls(file)
         Process.Start(file)
-        file = My.Computer.FileSystem.GetTempFileName.ToString & "_resumenBA.xls"
+        file = My.Computer.FileSystem.GetTempFileName & "_resumenBA.xls"
         ccResumen.ExportToXls(file)
         Process.Start(file)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

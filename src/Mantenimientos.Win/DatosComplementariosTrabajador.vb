@@ -138,7 +138,7 @@ Public Class DatosComplementariosTrabajador
         ' The suffix is appended to the temp file's full name, e.g.
         ' "tmp1A2B.tmp_DatosComplementariosTrabajador.xls", so the .xls is a separate file that
         ' Process.Start opens with its associated program.
-        Dim archivotemp As String = My.Computer.FileSystem.GetTempFileName.ToString & "_DatosComplementariosTrabajador.xls"
+        Dim archivotemp As String = My.Computer.FileSystem.GetTempFileName & "_DatosComplementariosTrabajador.xls"
         gvPrincipal.ExportToXls(archivotemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(archivotemp)

@@ -73,7 +73,7 @@ Public Class DescuentoPreferenciales
     Public Sub exportar()
         ' The suffix gives a path apart from the empty file GetTempFileName creates, and the .xls
         ' extension lets Process.Start open it with the associated program.
-        Dim rutex As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim rutex As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(rutex)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(rutex)

@@ -292,7 +292,7 @@ Public Class DespachoDistribucion
         ' GetTempFileName returns a unique name, so each export gets its own file, such as
         ' "…\tmpA1B2.tmpDespachoDistribucion.xls". The ".xls" ending decides which program opens
         ' it.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString() & "DespachoDistribucion.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName() & "DespachoDistribucion.xls"
         GridView1.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
 

@@ -11,7 +11,7 @@ Public Class DetalleCodigos
         ' GetTempFileName returns a .tmp path, so the export is named like
         ' "tmpA1B2.tmp_DetalleCodigos.xls", and the .xls ending lets Process.Start open it in the
         ' program registered for that type.
-        nomarchivo = My.Computer.FileSystem.GetTempFileName.ToString & "_DetalleCodigos.xls"
+        nomarchivo = My.Computer.FileSystem.GetTempFileName & "_DetalleCodigos.xls"
         gvPrincipal.ExportToXls(nomarchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         Process.Start(nomarchivo)

@@ -322,7 +322,7 @@ Public Class DevolucionCD
     Public Sub exportar()
         ' GetTempFileName creates an empty .tmp file; the export goes to a second path made by
         ' adding "_datos.xls" to that name.
-        Dim temp As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos" & ".xls"
+        Dim temp As String = My.Computer.FileSystem.GetTempFileName & "_datos" & ".xls"
 
         gvPrincipal.ExportToXls(temp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

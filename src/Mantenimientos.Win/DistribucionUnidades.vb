@@ -429,7 +429,7 @@ Public Class DistribucionUnidades
     Private Sub btnExportar_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportar.ItemClick
         ' GetTempFileName creates an empty temporary file. The export writes to that name with a
         ' suffix appended, which is a separate file.
-        Dim strExcel As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Distribucion_Unidades.xls"
+        Dim strExcel As String = My.Computer.FileSystem.GetTempFileName() & "_Distribucion_Unidades.xls"
         gvPrincipal.ExportToXls(strExcel)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' The file opens in whatever application is associated with .xls.

@@ -89,7 +89,7 @@ Public Class Documentos
         ' GetTempFileName returns a .tmp path; the suffix gives an .xls extension, e.g.
         ' "tmp1A2.tmp" becomes "tmp1A2.tmp_datos.xls", so Process.Start opens it with the program
         ' registered for .xls.
-        Dim path_temp As String = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        Dim path_temp As String = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
         gvPrincipal.ExportToXls(path_temp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(path_temp)

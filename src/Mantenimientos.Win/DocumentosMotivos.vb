@@ -56,7 +56,7 @@ Public Class DocumentosMotivos
         ' GetTempFileName returns a new temp file path, and the suffix is appended to it, e.g.
         ' "tmp1F3.tmp" becomes "tmp1F3.tmp_datos.xls". The .xls ending makes Process.Start open it
         ' with the program registered for that type.
-        Dim ne As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim ne As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         Me.gvPrincipal.ExportToXls(ne)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(ne)

@@ -13,7 +13,7 @@ Partial Public Class EStaCuentaCliente
 
         ' GetTempFileName returns a unique name, so adding the suffix gives each export its own
         ' path instead of overwriting an earlier one.
-        Dim filename As String = My.Computer.FileSystem.GetTempFileName.ToString + "_ListaVentas.xls"
+        Dim filename As String = My.Computer.FileSystem.GetTempFileName + "_ListaVentas.xls"
 
         GridView2.ExportToXls(filename)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

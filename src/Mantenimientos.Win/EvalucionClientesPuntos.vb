@@ -157,7 +157,7 @@ Public Class EvalucionClientesPuntos
     Sub Exportar()
         ' The appended suffix makes this a different file from the one GetTempFileName creates.
         ' Both stay in the temp folder.
-        Dim tmpFile As String = My.Computer.FileSystem.GetTempFileName().ToString & "_AnalisisVentas.xls"
+        Dim tmpFile As String = My.Computer.FileSystem.GetTempFileName() & "_AnalisisVentas.xls"
         PivotGridControl1.ExportToXls(tmpFile)
         AlertControl1.Show(Me, "Exportar a Excel", _
         "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -74,7 +74,7 @@ Public Class ExportacionEtiquetas
     End Sub
     Public Sub exportar()
         ' The unique temp-file name is used as a prefix so repeated exports do not collide.
-        Dim archivo_xls As String = My.Computer.FileSystem.GetTempFileName.ToString & "_ETIQUETAS_OC_" & numero_orden & ".xls"
+        Dim archivo_xls As String = My.Computer.FileSystem.GetTempFileName & "_ETIQUETAS_OC_" & numero_orden & ".xls"
         gvPrincipal.ExportToXls(archivo_xls)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(archivo_xls)

@@ -58,7 +58,7 @@ Public Class FabricanteVehiculo
         ' Appending "_datos.xls" gives a new path beside the file that GetTempFileName creates.
         ' The .xls extension lets Process.Start open it in the program associated with that
         ' extension.
-        archivo = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        archivo = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(archivo)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -70,7 +70,7 @@ Public Class FactorImportacionProveedor
         ' GetTempFileName creates an empty .tmp file; the suffix gives a new path ending in .xls,
         ' e.g. "tmp3F.tmp_datos.xls", so Process.Start opens it with the program registered for
         ' .xls.
-        Dim file As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim file As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(file)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         System.Diagnostics.Process.Start(file)

@@ -239,19 +239,19 @@ Partial Public Class FacturaBoletaLocal
         If Me.GridView2.IsFocusedView Then
             ' The suffix gives the temporary name an .xls extension, so Process.Start opens it
             ' with the program associated with that type.
-            sArchivoTemporal = My.Computer.FileSystem.GetTempFileName.ToString & "_Ventas.xls"
+            sArchivoTemporal = My.Computer.FileSystem.GetTempFileName & "_Ventas.xls"
             Me.GridView2.ExportToXls(sArchivoTemporal)
 
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(sArchivoTemporal)
         ElseIf Me.GridView1.IsFocusedView Then
-            sArchivoTemporal2 = My.Computer.FileSystem.GetTempFileName.ToString & "_Venta_Detalles.xls"
+            sArchivoTemporal2 = My.Computer.FileSystem.GetTempFileName & "_Venta_Detalles.xls"
             Me.GridView1.ExportToXls(sArchivoTemporal2)
 
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(sArchivoTemporal2)
         ElseIf Me.GridView3.IsFocusedView Then
-            sArchivoTemporal3 = My.Computer.FileSystem.GetTempFileName.ToString & "_Venta_Formas_Pago.xls"
+            sArchivoTemporal3 = My.Computer.FileSystem.GetTempFileName & "_Venta_Formas_Pago.xls"
             Me.GridView3.ExportToXls(sArchivoTemporal3)
 
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -256,19 +256,19 @@ Partial Public Class FacturaBoletaRemoto
         If GridView2.IsFocusedView Then
             ' GetTempFileName creates an empty .tmp file, and the suffix makes a second file
             ' beside it, for example "tmpXXXX.tmp_Ventas.xls".
-            Dim filname As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Ventas.xls"
+            Dim filname As String = My.Computer.FileSystem.GetTempFileName() & "_Ventas.xls"
             GridView2.ExportToXls(filname)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", Global.Mantenimientos.Win.My.Resources.Resources.ok)
             ' This opens the file with whatever program Windows associates with .xls.
             System.Diagnostics.Process.Start(filname)
         ElseIf GridView1.IsFocusedView Then
-            Dim filname As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Venta_Detalles.xls"
+            Dim filname As String = My.Computer.FileSystem.GetTempFileName() & "_Venta_Detalles.xls"
             GridView1.ExportToXls(filname)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", Global.Mantenimientos.Win.My.Resources.Resources.ok)
 
             System.Diagnostics.Process.Start(filname)
         ElseIf GridView3.IsFocusedView Then
-            Dim filname As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Venta_Formas_Pago.xls"
+            Dim filname As String = My.Computer.FileSystem.GetTempFileName() & "_Venta_Formas_Pago.xls"
             GridView3.ExportToXls(filname)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", Global.Mantenimientos.Win.My.Resources.Resources.ok)
 

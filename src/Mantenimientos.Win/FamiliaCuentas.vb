@@ -177,7 +177,7 @@ Public Class FamiliaCuentas
         ' GetTempFileName creates an empty .tmp file, and the suffix is added after it. For
         ' example, "tmp5A3.tmp" becomes "tmp5A3.tmp_Familia_Productos.xls", and that new file is
         ' the one written.
-        Dim MyArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Familia_Productos.xls"
+        Dim MyArchivo As String = My.Computer.FileSystem.GetTempFileName & "_Familia_Productos.xls"
         TreeList1.ExportToXls(MyArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever application is associated with .xls.

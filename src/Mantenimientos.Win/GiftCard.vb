@@ -42,7 +42,7 @@ Public Class GiftCard
     Public Sub exportar()
         ' GetTempFileName creates an empty temp file, and the suffix makes a second, new path. For
         ' example "tmp1A.tmp" becomes "tmp1A.tmp_datos.xls".
-        Dim filename As String = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        Dim filename As String = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
         gvPrincipal.ExportToXls(filename)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' This opens the exported file with whatever application Windows associates with .xls.

@@ -121,7 +121,7 @@ Public Class GrupoAprobadores
     Sub Exportar()
         ' The suffix ends the path in .xls, so Process.Start opens it with the spreadsheet
         ' program.
-        Dim nombreArchivo As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Ordenes_Compra.xls"
+        Dim nombreArchivo As String = My.Computer.FileSystem.GetTempFileName() & "_Ordenes_Compra.xls"
         GridView1.ExportToXls(nombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(nombreArchivo)

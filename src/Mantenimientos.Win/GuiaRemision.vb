@@ -314,7 +314,7 @@ Public Class GuiaRemision
         Else
             ' The suffix is added to the temp file's name, so the workbook is written to a new
             ' file next to the empty temp file.
-            sArchivo = My.Computer.FileSystem.GetTempFileName().ToString + "_Guia_Remision.xls"
+            sArchivo = My.Computer.FileSystem.GetTempFileName() + "_Guia_Remision.xls"
             GridView1.ExportToXls(sArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Process.Start(sArchivo)

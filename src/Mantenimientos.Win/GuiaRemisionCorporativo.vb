@@ -306,7 +306,7 @@ Public Class GuiaRemisionCorporativo
         ' GetTempFileName creates an empty file, and the suffix makes a separate path such as
         ' "tmpA1.tmp_Guia_Remision.xls". Process.Start then opens that path with the program
         ' associated with .xls.
-        RutaTemporal = My.Computer.FileSystem.GetTempFileName.ToString & "_Guia_Remision.xls"
+        RutaTemporal = My.Computer.FileSystem.GetTempFileName & "_Guia_Remision.xls"
         GridView1.ExportToXls(RutaTemporal)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(RutaTemporal)

@@ -65,7 +65,7 @@ Public Class HD_NC_Pendientes_Fusion
     Sub exportar()
         ' The ".xls" suffix makes Process.Start open the file with the program registered for that
         ' extension.
-        Dim path As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim path As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
 
         gvPrincipal.ExportToXls(path)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

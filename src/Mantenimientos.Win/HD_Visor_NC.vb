@@ -22,7 +22,7 @@ Public Class HD_Visor_NC
         Dim dir As String
         ' The suffix keeps the temp name unique and ends the path in .xls, so Process.Start opens
         ' it as a spreadsheet.
-        dir = My.Computer.FileSystem.GetTempFileName().ToString + "_datos.xls"
+        dir = My.Computer.FileSystem.GetTempFileName() + "_datos.xls"
         gvPrincipal.ExportToXls(dir)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Diagnostics.Process.Start(dir)

@@ -21,7 +21,7 @@ Public Class HD_Visor_TxT_Torbetor
         actualizar()
     End Sub
     Sub exportar()
-        Dim a As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_datos.xls"
+        Dim a As String = My.Computer.FileSystem.GetTempFileName() + "_datos.xls"
         gvPrincipal.ExportToXls(a)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -35,7 +35,7 @@ Public Class HistorialPrecios
     End Sub
 
     Private Sub btnExportar_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportar.ItemClick
-        Dim MyArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Historial_Precios.xls"
+        Dim MyArchivo As String = My.Computer.FileSystem.GetTempFileName & "_Historial_Precios.xls"
         GridControl1.ExportToXls(MyArchivo)
         Process.Start(MyArchivo)
     End Sub

@@ -32,7 +32,7 @@ Public Class Historial_OP
 
         Dim nameFile As String
         ' Each export gets a new unique name, so earlier exports are never overwritten.
-        nameFile = My.Computer.FileSystem.GetTempFileName().ToString & "_historial_op.xls"
+        nameFile = My.Computer.FileSystem.GetTempFileName() & "_historial_op.xls"
         gvPrincipal.ExportToXls(nameFile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         ' Opens the file with the program Windows associates with .xls.

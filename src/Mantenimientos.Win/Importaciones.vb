@@ -47,7 +47,7 @@ Public Class Importaciones
     Public Sub exportar()
         ' GetTempFileName creates an empty file, and the suffix makes a second name, e.g.
         ' tmpAB12.tmp becomes tmpAB12.tmp_datos.xls.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_datos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName() + "_datos.xls"
         gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
 

@@ -313,7 +313,7 @@ Partial Public Class ImportacionesEdit
     Sub Exportar(Gv As DevExpress.XtraGrid.GridControl)
         ' GetTempFileName creates an empty temporary file. Adding the suffix makes a second file
         ' name next to it, and the export is written to that second name.
-        Dim pathTemp As String = My.Computer.FileSystem.GetTempFileName.ToString & "_importacion.xls"
+        Dim pathTemp As String = My.Computer.FileSystem.GetTempFileName & "_importacion.xls"
         Gv.ExportToXls(pathTemp)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

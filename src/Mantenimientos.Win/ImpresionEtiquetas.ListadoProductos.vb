@@ -251,7 +251,7 @@ Partial Public Class ImpresionEtiquetas
         Else
             ' GetTempFileName creates an empty file. The suffix gives a separate, unique name, and
             ' Process.Start then opens it with the program associated with .xls.
-            Nombre_Archivo = My.Computer.FileSystem.GetTempFileName().ToString & "_Impresion_Etiquetas.xls"
+            Nombre_Archivo = My.Computer.FileSystem.GetTempFileName() & "_Impresion_Etiquetas.xls"
             gvProductos1.ExportToXls(Nombre_Archivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
             Process.Start(Nombre_Archivo)

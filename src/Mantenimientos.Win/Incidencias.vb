@@ -67,7 +67,7 @@ Public Class Incidencias
         ' GetTempFileName creates an empty .tmp file. Appending "_datos.xls" gives a second,
         ' unused path, and the .xls extension lets Process.Start open it with the associated
         ' program.
-        Dim p As String = My.Computer.FileSystem.GetTempFileName().ToString + "_datos.xls"
+        Dim p As String = My.Computer.FileSystem.GetTempFileName() + "_datos.xls"
         gvPrincipal.ExportToXls(p)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(p)

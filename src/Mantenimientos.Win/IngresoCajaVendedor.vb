@@ -136,7 +136,7 @@ Public Class IngresoCajaVendedor
     ''' </summary>
     Public Sub Exportar()
         'definimos la ubicacion del archivo
-        Dim ubicacion = My.Computer.FileSystem.GetTempFileName.ToString + "_Partes_Entrada.xls"
+        Dim ubicacion = My.Computer.FileSystem.GetTempFileName + "_Partes_Entrada.xls"
 
         'exportamos                                   
         Me.gvDatos.ExportToXls(ubicacion)

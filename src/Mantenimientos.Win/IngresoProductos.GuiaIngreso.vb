@@ -493,7 +493,7 @@ Partial Public Class IngresoProductos
 #End Region
 
     Public Sub Exportar()
-        Dim rutatemp As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Ingreso_Mercaderia.xls"
+        Dim rutatemp As String = My.Computer.FileSystem.GetTempFileName + "_Ingreso_Mercaderia.xls"
 
         GridView2.ExportToXls(rutatemp)
 

@@ -221,7 +221,7 @@ Public Class InventarioEdit
     Public Sub Exportar()
         ' GetTempFileName creates an empty temp file. Appending the suffix gives a separate name
         ' for the export.
-        Dim _Temporal As String = My.Computer.FileSystem.GetTempFileName().ToString
+        Dim _Temporal As String = My.Computer.FileSystem.GetTempFileName()
         Dim _File = _Temporal + "_Inventario.xls"
         GridView1.ExportToXls(_File)
         My.Computer.FileSystem.DeleteFile(_Temporal)

@@ -74,11 +74,11 @@ Public Class KardexAlmacen
 
         If ExcelVersion > 11 Then
             'version 2007 o Superior
-            ruta = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xlsx"
+            ruta = My.Computer.FileSystem.GetTempFileName + "_datos.xlsx"
             gvKardex.ExportToXlsx(ruta)
         Else
             'version 2003 o inferior
-            ruta = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+            ruta = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
             gvKardex.ExportToXls(ruta)
         End If
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -570,7 +570,7 @@ Public Class KardexProducto
             ' GetTempFileName creates an empty .tmp file, and the export goes to a separate file
             ' whose name appends "_Kardex_Producto.xls" to it. That file is then opened with its
             ' associated application.
-            sFile = My.Computer.FileSystem.GetTempFileName.ToString & "_Kardex_Producto.xls"
+            sFile = My.Computer.FileSystem.GetTempFileName & "_Kardex_Producto.xls"
             gvKardex.ExportToXls(sFile)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Process.Start(sFile)

@@ -50,7 +50,7 @@ Public Class KardexVsAsientos
     Sub exportar()
         ' The export is written next to the temp file with a "_datos.xlsx" suffix, then opened
         ' with the program associated with .xlsx.
-        Dim nombre As String = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xlsx"
+        Dim nombre As String = My.Computer.FileSystem.GetTempFileName + "_datos.xlsx"
         gvPrincipal.ExportToXlsx(nombre)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(nombre)

@@ -25,7 +25,7 @@ Public Class KardexVsVoucherXCuenta
     End Sub
 
     Public Sub exportar()
-        Dim ruta As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xlsx"
+        Dim ruta As String = My.Computer.FileSystem.GetTempFileName & "_datos.xlsx"
         gvPrincipal.ExportToXlsx(ruta)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(ruta)

@@ -105,7 +105,7 @@ Public Class LineaContable
     Public Sub exportar()
         ' GetTempFileName creates an empty temp file; adding the suffix gives a separate path for
         ' the export.
-        Dim Nombre As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim Nombre As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(Nombre)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows associates with .xls.

@@ -81,7 +81,7 @@ Public Class LiquidacionConsignacion
         Dim strArchivo As String
 
         ' Obtenemos el nombre del archivo temporal 
-        Dim strTemporal As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim strTemporal As String = My.Computer.FileSystem.GetTempFileName
         strArchivo = strTemporal & "_datos.xls"
         My.Computer.FileSystem.DeleteFile(strTemporal)
 

@@ -184,7 +184,7 @@ Public Class LiquidacionTortevex
 
         ' GetTempFileName creates an empty file. The suffix makes a new path ending in .xls, so
         ' Process.Start opens it with the program registered for that extension.
-        resultPath = My.Computer.FileSystem.GetTempFileName.ToString + "_Partes_Salida.xls"
+        resultPath = My.Computer.FileSystem.GetTempFileName + "_Partes_Salida.xls"
         GridView1.ExportToXls(resultPath)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(resultPath)

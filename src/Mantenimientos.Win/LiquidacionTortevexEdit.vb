@@ -614,7 +614,7 @@ Public Class LiquidacionTortevexEdit
     Public Sub Exportar()
         ' GetTempFileName creates an empty file. The suffixed name means the export is written to
         ' a separate file beside it.
-        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Documento.xls"
+        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName & "_Documento.xls"
         gvVentas.ExportToXls(Archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever application is associated with .xls.

@@ -232,10 +232,10 @@ Partial Public Class LiquidacionesTalratro
             ' GetTempFileName already creates an empty temp file. The suffix gives a separate name
             ' ending in .xls, so Process.Start opens it with the application registered for that
             ' extension.
-            fichero = My.Computer.FileSystem.GetTempFileName().ToString & "_Doc_Venta.xls"
+            fichero = My.Computer.FileSystem.GetTempFileName() & "_Doc_Venta.xls"
             GridView1.ExportToXls(fichero)
         Else
-            fichero = My.Computer.FileSystem.GetTempFileName().ToString & "_Doc_Venta_credito.xls"
+            fichero = My.Computer.FileSystem.GetTempFileName() & "_Doc_Venta_credito.xls"
             gvCobranza.ExportToXls(fichero)
         End If
 

@@ -442,7 +442,7 @@ Public Class LiquidiacionConsignaciones
             gcLiquidacion.ExportToXls(ConfigurationManager.AppSettings("ruta_xls") & nom_archivo)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", nom_archivo), "OK", My.Resources.ok)
         Else
-            Dim nom_archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+            Dim nom_archivo As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
             gcLiquidacion.ExportToXls(nom_archivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(nom_archivo)

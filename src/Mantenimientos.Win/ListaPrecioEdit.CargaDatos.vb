@@ -178,7 +178,7 @@ Partial Public Class ListaPrecioEdit
 
             ' GetTempFileName creates an empty .tmp file and returns its path. Adding the suffix
             ' gives each export a new file name, and the .tmp file is left in place.
-            Dim targetPath As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xlsx"
+            Dim targetPath As String = My.Computer.FileSystem.GetTempFileName & "_Productos.xlsx"
             Me.gvProductos.ExportToXlsx(targetPath)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             ' Opens the workbook with whatever program Windows associates with .xlsx.
@@ -186,14 +186,14 @@ Partial Public Class ListaPrecioEdit
 
         ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then      'Genericos
 
-            Dim targetPath As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Genericos.xlsx"
+            Dim targetPath As String = My.Computer.FileSystem.GetTempFileName & "_Genericos.xlsx"
             Me.gvGenericos.ExportToXlsx(targetPath)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(targetPath)
 
         ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage3 Then      'Lineas
 
-            Dim targetPath As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Descuentos_Linea.xlsx"
+            Dim targetPath As String = My.Computer.FileSystem.GetTempFileName & "_Descuentos_Linea.xlsx"
             Me.gvLineas.ExportToXlsx(targetPath)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(targetPath)

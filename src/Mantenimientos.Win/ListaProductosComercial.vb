@@ -456,7 +456,7 @@ Public Class ListaProductosComercial
 
         ' GetTempFileName creates an empty .tmp file. The export goes to that name plus
         ' "_Productos.xls", so each export leaves both files in the temp folder.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Productos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName() & "_Productos.xls"
 
         gvProducto.ExportToXls(archivo)
 

@@ -472,7 +472,7 @@ Public Class ListaProductosProduccion
         ' The export name is the temp file name plus a suffix, for example
         ' "tmp1A2.tmp_Productos.xls". The file then opens in whatever program is associated with
         ' .xls.
-        Dim strarchivo = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xls"
+        Dim strarchivo = My.Computer.FileSystem.GetTempFileName & "_Productos.xls"
 
         gvProducto.ExportToXls(strarchivo)
 

@@ -169,7 +169,7 @@ Public Class Man_Adjuntar
     Sub Exportar()
         ' The appended name gives the temp file an .xls extension so Process.Start opens it in the
         ' spreadsheet program.
-        Dim nombreArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Adjuntos.xls"
+        Dim nombreArchivo As String = My.Computer.FileSystem.GetTempFileName + "_Adjuntos.xls"
         GridView2.ExportToXls(nombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(nombreArchivo)

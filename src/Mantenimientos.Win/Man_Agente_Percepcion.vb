@@ -154,7 +154,7 @@ Public Class Man_Agente_Percepcion
         Dim FileName As String
         ' GetTempFileName creates an empty file, and the export goes to a second path built by
         ' appending the suffix.
-        FileName = My.Computer.FileSystem.GetTempFileName.ToString & "_Agentes_Percepcion.xls"
+        FileName = My.Computer.FileSystem.GetTempFileName & "_Agentes_Percepcion.xls"
 
         GridView1.ExportToXls(FileName)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

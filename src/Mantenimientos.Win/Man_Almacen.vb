@@ -139,7 +139,7 @@ Public Class Man_Almacen
     Sub Exportar()
         ' The suffix makes the path end in .xls, so Process.Start opens it with the program
         ' registered for Excel files.
-        Dim TempName As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim TempName As String = My.Computer.FileSystem.GetTempFileName
         Dim Filename As String = TempName + "_Almacenes.xls"
         My.Computer.FileSystem.DeleteFile(TempName)
         GridView2.ExportToXls(Filename)

@@ -153,7 +153,7 @@ Public Class Man_Almacen_Movimiento
     Sub Exportar()
         ' The suffix is added to a unique temp name, so repeated exports never overwrite each
         ' other. The ".xls" ending lets the shell pick the spreadsheet program.
-        Dim path As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_Movimientos_Almacen.xls"
+        Dim path As String = My.Computer.FileSystem.GetTempFileName() + "_Movimientos_Almacen.xls"
         GridView2.ExportToXls(path)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' This call is outside any Try, so a missing file association raises to the caller.

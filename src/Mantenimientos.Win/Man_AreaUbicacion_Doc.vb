@@ -110,7 +110,7 @@ Public Class Man_AreaUbicacion_Doc
     Public Sub Exportar()
         ' GetTempFileName creates an empty .tmp file. The added suffix gives each export a new
         ' name next to it.
-        Dim strArchivoGuardar As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Ubicacion_Area.xls"
+        Dim strArchivoGuardar As String = My.Computer.FileSystem.GetTempFileName + "_Ubicacion_Area.xls"
         Me.GridView2.ExportToXls(strArchivoGuardar)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.

@@ -86,7 +86,7 @@ Public Class Man_Area_Comercial
     Public Sub Exportar()
         ' The appended suffix makes the path end in .xls, so Process.Start below opens it with the
         ' application registered for that extension.
-        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_AreaComercial.xls"
+        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName & "_AreaComercial.xls"
         GridView2.ExportToXls(Archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(Archivo)

@@ -176,7 +176,7 @@ Public Class Man_Area_Trabajo
 
         ' Appending to a temp file name gives each export its own file, e.g.
         ' "tmp3F.tmp_Areas_Trabajo.xls".
-        Dim outputFile As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_Areas_Trabajo.xls"
+        Dim outputFile As String = My.Computer.FileSystem.GetTempFileName() + "_Areas_Trabajo.xls"
 
         GridView2.ExportToXls(outputFile)
 

@@ -129,7 +129,7 @@ Public Class Man_Auditores
     End Sub
     Public Sub Exportar()
         ''''''''''''''''Exportación a Excel'''''''''''''''''''
-        Dim Ruta As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Auditores.xls"
+        Dim Ruta As String = My.Computer.FileSystem.GetTempFileName + "_Auditores.xls"
         GridView2.ExportToXls(Ruta)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(Ruta)

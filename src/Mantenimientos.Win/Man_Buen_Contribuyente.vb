@@ -132,7 +132,7 @@ Public Class Man_Buen_Contribuyente
     Sub Exportar()
         ' GetTempFileName creates a unique empty file. Adding the suffix gives a new name for
         ' every export.
-        Dim Archivo_Temporal As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Buenos_Contribuyentes.xls"
+        Dim Archivo_Temporal As String = My.Computer.FileSystem.GetTempFileName + "_Buenos_Contribuyentes.xls"
         GridView1.ExportToXls(Archivo_Temporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(Archivo_Temporal)

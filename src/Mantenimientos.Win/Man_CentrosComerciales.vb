@@ -145,7 +145,7 @@ Public Class Man_CentrosComerciales
       Dim NombreArchivo As String
       ' The appended ".xls" lets Process.Start open the file with whatever program is associated
       ' with that extension.
-      Dim ArchivoTemporal As String = My.Computer.FileSystem.GetTempFileName.ToString
+      Dim ArchivoTemporal As String = My.Computer.FileSystem.GetTempFileName
       NombreArchivo = ArchivoTemporal & "_CentroComerciales.xls"
       My.Computer.FileSystem.DeleteFile(ArchivoTemporal)
       GridView2.ExportToXls(NombreArchivo)

@@ -165,7 +165,7 @@ Partial Public Class Man_Cliente
     Public Sub Exportar()
         ' GetTempFileName creates an empty .tmp file and returns its path. The suffix makes a
         ' separate name, such as "tmpA1B2.tmp_Clientes.xls", and the .tmp file is then deleted.
-        Dim Temporal As String = My.Computer.FileSystem.GetTempFileName().ToString()
+        Dim Temporal As String = My.Computer.FileSystem.GetTempFileName()
         Dim Archivo As String = Temporal & "_Clientes.xls"
         My.Computer.FileSystem.DeleteFile(Temporal)
         GridView1.ExportToXls(Archivo)

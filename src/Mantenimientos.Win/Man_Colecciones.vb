@@ -157,7 +157,7 @@ Public Class Man_Colecciones
         Dim pathFile As String
         ' The suffix gives the file an .xls extension, so Process.Start opens it with the program
         ' registered for that type.
-        pathFile = My.Computer.FileSystem.GetTempFileName().ToString & "_Colecciones.xls"
+        pathFile = My.Computer.FileSystem.GetTempFileName() & "_Colecciones.xls"
         GridView2.ExportToXls(pathFile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(pathFile)

@@ -146,7 +146,7 @@ Public Class Man_Conceptos_Gastos
 
         ' The suffix makes a second file name next to the empty temp file, for example
         ' "tmp1A2.tmp_Concepto.xls".
-        nombreArchivo = My.Computer.FileSystem.GetTempFileName.ToString + "_Concepto.xls"
+        nombreArchivo = My.Computer.FileSystem.GetTempFileName + "_Concepto.xls"
 
         GridView2.ExportToXls(nombreArchivo)
 

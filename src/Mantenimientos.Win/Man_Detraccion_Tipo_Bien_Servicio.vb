@@ -110,7 +110,7 @@ Public Class Man_Detraccion_Tipo_Bien_Servicio
     Sub Exportar()
       ' GetTempFileName gives a new name on each call, and the ".xls" ending lets Process.Start
       ' open the file with the program registered for it.
-      Dim Temporal As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Detracciones.xls"
+      Dim Temporal As String = My.Computer.FileSystem.GetTempFileName + "_Detracciones.xls"
       GridView2.ExportToXls(Temporal)
       AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
       System.Diagnostics.Process.Start(Temporal)

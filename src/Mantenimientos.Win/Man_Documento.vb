@@ -110,7 +110,7 @@ Public Class Man_Documento
     Sub Exportar()
         ' The suffix gives the unique temp name an .xls ending, for example
         ' "...\tmp1A2.tmp_Documentos.xls", so Process.Start opens it with the spreadsheet program.
-        Dim ruta As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Documentos.xls"
+        Dim ruta As String = My.Computer.FileSystem.GetTempFileName & "_Documentos.xls"
         GridView2.ExportToXls(ruta)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(ruta)

@@ -105,7 +105,7 @@ Public Class Man_Empresa
     Public Sub Exportar()
         ' The appended suffix gives the file an .xls extension, so Process.Start opens it with the
         ' program registered for that type.
-        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Empresas.xls"
+        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName + "_Empresas.xls"
         GridView2.ExportToXls(Archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(Archivo)

@@ -134,7 +134,7 @@ Public Class Man_Erp_Acceso
     Public Sub Exportar()
         ' The suffix is added to a fresh temporary file name, for example tmp5A3.tmp becomes
         ' tmp5A3.tmp_Accesos.xls.
-        Dim temporal As String = My.Computer.FileSystem.GetTempFileName().ToString()
+        Dim temporal As String = My.Computer.FileSystem.GetTempFileName()
         My.Computer.FileSystem.DeleteFile(temporal)
         Dim archivo As String = temporal + "_Accesos.xls"
         GridView2.ExportToXls(archivo)

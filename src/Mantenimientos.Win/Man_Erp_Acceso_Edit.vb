@@ -71,7 +71,7 @@ Partial Public Class Man_Erp_Acceso_Edit
     End Sub
 
     Private Sub btnExportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportar.ItemClick
-        Dim ruta As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Accesos.xls"
+        Dim ruta As String = My.Computer.FileSystem.GetTempFileName & "_Accesos.xls"
         GridView2.ExportToXls(ruta)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal: " & ruta, "OK", My.Resources.ok)
     End Sub

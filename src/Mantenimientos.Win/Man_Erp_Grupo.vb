@@ -143,7 +143,7 @@ Partial Public Class Man_Erp_Grupo
     Sub Exportar()
         ' GetTempFileName creates a unique empty file. Appending "_Grupos.xls" gives a distinct
         ' path next to it, for example "tmpA1.tmp_Grupos.xls".
-        Dim file = My.Computer.FileSystem.GetTempFileName().ToString() + "_Grupos.xls"
+        Dim file = My.Computer.FileSystem.GetTempFileName() + "_Grupos.xls"
         GridView2.ExportToXls(file)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' This opens the file with whatever program Windows associates with .xls.

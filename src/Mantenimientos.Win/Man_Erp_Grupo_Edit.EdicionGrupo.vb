@@ -123,7 +123,7 @@ Partial Public Class Man_Erp_Grupo_Edit
         ' GetTempFileName creates an empty temp file. The appended suffix gives a separate name,
         ' so each export writes a new .xls file.
         ' The empty file itself is removed once its name is taken.
-        Dim ArchivoTemporal As String = My.Computer.FileSystem.GetTempFileName().ToString
+        Dim ArchivoTemporal As String = My.Computer.FileSystem.GetTempFileName()
         Dim NombreArchivo As String = ArchivoTemporal + "_Usuarios.xls"
         My.Computer.FileSystem.DeleteFile(ArchivoTemporal)
         GridView2.ExportToXls(NombreArchivo)

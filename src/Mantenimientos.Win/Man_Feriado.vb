@@ -153,7 +153,7 @@ Public Class Man_Feriado
     Sub Exportar()
         ' A fresh temp name keeps each export distinct, e.g. "tmp1F.tmp" becomes
         ' "tmp1F.tmp_Feriados.xls".
-        Dim Escritorio As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Feriados.xls"
+        Dim Escritorio As String = My.Computer.FileSystem.GetTempFileName() & "_Feriados.xls"
         GridView2.ExportToXls(Escritorio)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' This opens the file with whatever program Windows associates with .xls.

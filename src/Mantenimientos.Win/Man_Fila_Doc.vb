@@ -108,7 +108,7 @@ Public Class Man_Fila_Doc
         Dim strArchivoExcel As String
         ' The suffix makes each export's name unique and ends it in .xls, so Process.Start opens
         ' it with the program registered for that extension.
-        strArchivoExcel = My.Computer.FileSystem.GetTempFileName.ToString & "_Ubicacion_Fila.xls"
+        strArchivoExcel = My.Computer.FileSystem.GetTempFileName & "_Ubicacion_Fila.xls"
         GridView2.ExportToXls(strArchivoExcel)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(strArchivoExcel)

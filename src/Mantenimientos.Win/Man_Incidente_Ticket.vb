@@ -199,7 +199,7 @@ Public Class Man_Incidente_Ticket
 
         ' The export goes to a new name built from a temp file name. Process.Start then opens it
         ' with the program associated with .xls.
-        Filename = My.Computer.FileSystem.GetTempFileName.ToString + "_incidenteTicket.xls"
+        Filename = My.Computer.FileSystem.GetTempFileName + "_incidenteTicket.xls"
         gvPrincipal.ExportToXls(Filename)
         AlertControl1.Show(Me,
                             "Exportar a Excel",

@@ -128,7 +128,7 @@ Public Class Man_Incidentes
         Dim strNombre As String
         ' The .xls suffix is added to the temp name so that Process.Start opens the file with the
         ' program registered for that extension.
-        strNombre = My.Computer.FileSystem.GetTempFileName.ToString & "_incidente.xls"
+        strNombre = My.Computer.FileSystem.GetTempFileName & "_incidente.xls"
         GridView2.ExportToXls(strNombre)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(strNombre)

@@ -114,7 +114,7 @@ Public Class Man_Interfaces
   Sub Exportar()
     ' GetTempFileName creates a new .tmp file, and the suffix gives a separate path for each
     ' export; the .tmp file itself is left in place.
-    Dim archivo = My.Computer.FileSystem.GetTempFileName.ToString + "_Interfaces.xls" 'nombre de archivo
+    Dim archivo = My.Computer.FileSystem.GetTempFileName + "_Interfaces.xls" 'nombre de archivo
     gvInterfaces.ExportToXls(archivo)
     AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
     ' This opens the exported file in whatever program the system associates with .xls files.

@@ -91,7 +91,7 @@ Public Class Man_Localizacion
     Public Sub Exportar()
         ' GetTempFileName creates a unique empty file; appending the suffix gives the export its
         ' own name beside it, ending in .xls.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Localizacion.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName + "_Localizacion.xls"
         Localizacion.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows associates with .xls.

@@ -102,7 +102,7 @@ Public Class Man_Modulo_Comercial
         Dim file As String
         ' The suffix gives the shell an .xls extension to open, e.g.
         ' "tmp3F2A.tmp_AreaComercial.xls".
-        file = My.Computer.FileSystem.GetTempFileName.ToString + "_AreaComercial.xls"
+        file = My.Computer.FileSystem.GetTempFileName + "_AreaComercial.xls"
         GridView2.ExportToXls(file)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows associates with .xls.

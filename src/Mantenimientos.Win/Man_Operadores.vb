@@ -138,7 +138,7 @@ Public Class Man_Operadores
         ' The appended suffix makes this a different path from the file GetTempFileName creates.
         ' The .xls extension lets Process.Start open the export with the program registered for
         ' it.
-        Dim tmp As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim tmp As String = My.Computer.FileSystem.GetTempFileName
         My.Computer.FileSystem.DeleteFile(tmp)
         Dim fic As String = tmp + "_operador.xls"
         GridView2.ExportToXls(fic)

@@ -139,7 +139,7 @@ Public Class Man_ParametroMax
     Sub Exportar()
         Dim strPathFile As String
         ' The suffix gives a new path beside the temp file, so the export writes a separate file.
-        strPathFile = My.Computer.FileSystem.GetTempFileName.ToString + "_ParametroMaximo.xlsx"
+        strPathFile = My.Computer.FileSystem.GetTempFileName + "_ParametroMaximo.xlsx"
         GridView2.ExportToXlsx(strPathFile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows associates with xlsx.

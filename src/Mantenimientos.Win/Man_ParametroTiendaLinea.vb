@@ -106,7 +106,7 @@ Public Class Man_ParametroTiendaLinea
         ' The suffix is added after the temp name, e.g. "tmpA1.tmp" becomes
         ' "tmpA1.tmp_ParametroTiendaLinea.xls", so the file written is not the one GetTempFileName
         ' created.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_ParametroTiendaLinea.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName + "_ParametroTiendaLinea.xls"
         ' Exports the view rather than TB, so rows hidden by the auto-filter row are left out.
         GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

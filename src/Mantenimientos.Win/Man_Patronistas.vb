@@ -111,7 +111,7 @@ Public Class Man_Patronistas
     Public Sub Exportar()
         ' The .xls suffix lets Process.Start open the file with the spreadsheet program, e.g.
         ' "tmp3F.tmp" becomes "tmp3F.tmp_Patronistas.xls".
-        Dim Fichero As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Patronistas.xls"
+        Dim Fichero As String = My.Computer.FileSystem.GetTempFileName & "_Patronistas.xls"
         GridView2.ExportToXls(Fichero)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         Process.Start(Fichero)

@@ -326,10 +326,10 @@ Partial Public Class Man_Producto
             If GridView1.RowCount < 65000 Then
                 ' GetTempFileName creates an empty .tmp file. The export is written beside it
                 ' under that name plus a suffix, for example "tmp1A2B.tmp_Productos.xls".
-                xlsFile = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xls"
+                xlsFile = My.Computer.FileSystem.GetTempFileName & "_Productos.xls"
                 GridView1.ExportToXls(xlsFile, xlsOptionEx)
             Else
-                xlsFile = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xlsx"
+                xlsFile = My.Computer.FileSystem.GetTempFileName & "_Productos.xlsx"
                 GridView1.ExportToXlsx(xlsFile)
             End If
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -213,7 +213,7 @@ Public Class Man_Proveedor
         Else
             ' GetTempFileName creates an empty .tmp file. The suffix makes a separate file name
             ' next to it, which is then opened with the program registered for .xlsx.
-            Nom_Archivo = My.Computer.FileSystem.GetTempFileName.ToString + "_Proveedores.xlsx"
+            Nom_Archivo = My.Computer.FileSystem.GetTempFileName + "_Proveedores.xlsx"
             GridView1.ExportToXlsx(Nom_Archivo, xlOptions)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(Nom_Archivo)

@@ -136,7 +136,7 @@ Public Class Man_Reposiciones_SOQ
     Public Sub Exportar()
         ' GetTempFileName gives a fresh path on every call, so repeated exports do not overwrite
         ' each other. The suffix makes the final file an .xls.
-        Dim tempfile As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim tempfile As String = My.Computer.FileSystem.GetTempFileName
         Dim filename As String = tempfile + "_Reposiciones_SOQ.xls"
         System.IO.File.Delete(tempfile)
         Me.GridView2.ExportToXls(filename)

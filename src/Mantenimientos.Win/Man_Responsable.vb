@@ -133,7 +133,7 @@ Public Class Man_Responsable
         Dim archivo As String
         ' The suffix makes every export a new path ending in .xls, so an earlier file that is
         ' still open is never overwritten.
-        archivo = My.Computer.FileSystem.GetTempFileName.ToString & "_" & "Responsable.xls"
+        archivo = My.Computer.FileSystem.GetTempFileName & "_" & "Responsable.xls"
         GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows associates with .xls.

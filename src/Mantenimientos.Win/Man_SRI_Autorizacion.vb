@@ -128,7 +128,7 @@ Public Class Man_SRI_Autorizacion
     Sub Exportar()
         ' The suffix gives an .xls extension, e.g. "tmp1A2B.tmp_Autorizaciones.xls", so the shell
         ' opens it with the spreadsheet program.
-        Dim Temporal As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Autorizaciones.xls"
+        Dim Temporal As String = My.Computer.FileSystem.GetTempFileName & "_Autorizaciones.xls"
         Me.GridView2.ExportToXls(Temporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(Temporal)

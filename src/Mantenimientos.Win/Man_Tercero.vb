@@ -160,7 +160,7 @@ Public Class Man_Tercero
     Public Sub Exportar()
 
         ' The .xls suffix lets Process.Start open the file with the spreadsheet handler.
-        Dim sFile As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Terceros.xls"
+        Dim sFile As String = My.Computer.FileSystem.GetTempFileName & "_Terceros.xls"
 
         GridView1.ExportToXls(sFile)
 

@@ -121,7 +121,7 @@ Public Class Man_Tipo_Localizacion
 
         ' The suffix goes after the full temp name, e.g. "tmp1A2B.tmp" becomes
         ' "tmp1A2B.tmp_TipoLocalizacion.xls".
-        Dim ubicacion As String = My.Computer.FileSystem.GetTempFileName.ToString + "_TipoLocalizacion.xls"
+        Dim ubicacion As String = My.Computer.FileSystem.GetTempFileName + "_TipoLocalizacion.xls"
 
         TipoLocalizacion.ExportToXls(ubicacion)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -148,7 +148,7 @@ Public Class Man_Trabajador
     Public Sub Exportar()
         ' The suffix is appended to a fresh temp name, for example "tmp1A2B.tmp_Trabajadores.xls",
         ' so each export gets its own file.
-        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Trabajadores.xls"
+        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName + "_Trabajadores.xls"
         GridView1.ExportToXls(Archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(Archivo)

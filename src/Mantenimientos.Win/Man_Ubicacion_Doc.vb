@@ -115,7 +115,7 @@ Public Class Man_Ubicacion_Doc
         ' The suffix turns the unique temporary name into a path ending in .xls, for example
         ' "tmp3F2A.tmp_Archivo_Ubicacion.xls", so each export gets its own file and the shell
         ' opens it with the spreadsheet program.
-        Dim tempBase As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim tempBase As String = My.Computer.FileSystem.GetTempFileName
         My.Computer.FileSystem.DeleteFile(tempBase)
         Dim archivo As String = tempBase & "_Archivo_Ubicacion.xls"
         GridView2.ExportToXls(archivo)

@@ -130,7 +130,7 @@ Public Class Man_Usuario
     Sub Exportar()
         ' The temp name gets a suffix, giving a path like "tmp1A2.tmp_Grupos.xls", so each export
         ' writes a new file.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Grupos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName & "_Grupos.xls"
         GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.

@@ -58,7 +58,7 @@ Public Class Man_Usuario_Edit
     Public Sub Exportar()
         ' Appending a suffix to the temp file name gives a new path, so the export never
         ' overwrites that temp file.
-        Dim _Temporal As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim _Temporal As String = My.Computer.FileSystem.GetTempFileName
         My.Computer.FileSystem.DeleteFile(_Temporal)
         Dim _ArchivoExcel As String = _Temporal & "_Usuario_Grupos.xls"
         GridView2.ExportToXls((_ArchivoExcel))

@@ -127,7 +127,7 @@ Public Class Man_Zona
         ' GetTempFileName creates an empty .tmp file. The suffix makes a separate name, so that
         ' file is removed once the export is written. The .xls ending lets Process.Start open the export in the associated
         ' program.
-        Dim ArchivoTemporal As String = My.Computer.FileSystem.GetTempFileName().ToString
+        Dim ArchivoTemporal As String = My.Computer.FileSystem.GetTempFileName()
         NombreArchivo = ArchivoTemporal & "_Zona" & ".xls"
         GridView2.ExportToXls(NombreArchivo)
         My.Computer.FileSystem.DeleteFile(ArchivoTemporal)

@@ -126,7 +126,7 @@ Public Class Man_Zona_Comercial
         Dim destino As String
         ' The "_Zona.xls" suffix on the temp path lets the shell open the file with the .xls
         ' handler.
-        destino = My.Computer.FileSystem.GetTempFileName.ToString & "_Zona.xls"
+        destino = My.Computer.FileSystem.GetTempFileName & "_Zona.xls"
         GridView2.ExportToXls(destino)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(destino)

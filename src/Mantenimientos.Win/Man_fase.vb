@@ -126,7 +126,7 @@ Public Class Man_fase
     End Sub
 
     Public Sub Exportar()
-        Dim fic As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Fases.xls"
+        Dim fic As String = My.Computer.FileSystem.GetTempFileName & "_Fases.xls"
         GridView2.ExportToXls(fic)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the exported file with the application associated with .xls files.

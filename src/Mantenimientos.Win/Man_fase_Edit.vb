@@ -206,7 +206,7 @@ Public Class Man_fase_Edit
         Dim pathFileXls As String
         ' GetTempFileName creates its own .tmp file, and the suffix gives a separate path, for
         ' example tmp1A.tmp_Responsables.xls.
-        pathFileXls = My.Computer.FileSystem.GetTempFileName.ToString & "_Responsables.xls"
+        pathFileXls = My.Computer.FileSystem.GetTempFileName & "_Responsables.xls"
         GridView2.ExportToXls(pathFileXls)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' The exported file is opened with the program associated with .xls.

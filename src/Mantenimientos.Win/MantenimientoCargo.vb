@@ -83,7 +83,7 @@ Public Class MantenimientoCargo
     Public Sub Exportar()
         Dim archivo As String
         Dim FILE_NAME As String
-        archivo = My.Computer.FileSystem.GetTempFileName.ToString()
+        archivo = My.Computer.FileSystem.GetTempFileName
         ' The unique temp name is kept and an extension is appended, so "tmpA1.tmp" becomes
         ' "tmpA1.tmp_Cargo.xls" and the shell opens it as a spreadsheet.
         FILE_NAME = archivo + "_Cargo.xls"

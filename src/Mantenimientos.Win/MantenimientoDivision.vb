@@ -79,7 +79,7 @@ Public Class MantenimientoDivision
         ' GetTempFileName already creates an empty file, so the suffix makes a second, distinct
         ' path. For example, "tmpA1.tmp" becomes "tmpA1.tmp_Division.xls", which Process.Start
         ' then opens with the program registered for .xls.
-        Dim ArchivoBase As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim ArchivoBase As String = My.Computer.FileSystem.GetTempFileName
         Dim ArchivoTemp As String = ArchivoBase & "_Division.xls"
         GridView2.ExportToXls(ArchivoTemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

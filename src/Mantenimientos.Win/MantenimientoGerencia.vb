@@ -119,7 +119,7 @@ Public Class MantenimientoGerencia
 
         ' Appending the suffix gives a new path beside the temp file, and the .xls ending lets
         ' Process.Start open the export in whichever program is associated with that type.
-        Dim sFichero As String = (My.Computer.FileSystem.GetTempFileName.ToString() + "_Gerencia.xls")
+        Dim sFichero As String = (My.Computer.FileSystem.GetTempFileName + "_Gerencia.xls")
         GridView2.ExportToXls(sFichero)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
 

@@ -130,7 +130,7 @@ Public Class MantenimientoModalidad
 #Region "RANGO EXPORTAR A EXCEL"
     Public Sub Exportar()
         ' The unique temp name keeps each export from overwriting an earlier one.
-        Dim Nombre As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Modalidad.xls"
+        Dim Nombre As String = My.Computer.FileSystem.GetTempFileName & "_Modalidad.xls"
         GridView2.ExportToXls(Nombre)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.

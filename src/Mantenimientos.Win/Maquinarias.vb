@@ -130,7 +130,7 @@ Public Class Maquinarias
     Public Sub Exportar()
         ' GetTempFileName creates an empty temp file. Appending "_Marcas.xls" gives a new name
         ' next to it, so the export never overwrites that file.
-        Dim Temporary_File_Name = My.Computer.FileSystem.GetTempFileName.ToString() + "_Marcas.xls"
+        Dim Temporary_File_Name = My.Computer.FileSystem.GetTempFileName + "_Marcas.xls"
         gvMaquinarias.ExportToXls(Temporary_File_Name)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' The .xls file opens in whatever program Windows associates with that extension.

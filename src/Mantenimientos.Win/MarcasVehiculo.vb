@@ -47,7 +47,7 @@ Public Class MarcasVehiculo
     Sub exportar()
         ' The .xls suffix lets Process.Start open the file with the program associated with that
         ' extension.
-        Dim rutatemp As String = My.Computer.FileSystem.GetTempFileName().ToString + "_datos.xls"
+        Dim rutatemp As String = My.Computer.FileSystem.GetTempFileName() + "_datos.xls"
         gvPrincipal.ExportToXls(rutatemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(rutatemp)

@@ -24,7 +24,7 @@ Public Class MillasBenefit
     Public Sub exportar()
         ' GetTempFileName creates an empty .tmp file. The suffix makes a separate path next to it,
         ' which Process.Start opens with the associated program.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_MillasBenefit.xlsX"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName & "_MillasBenefit.xlsX"
         gvPrincipal.ExportToXlsx(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(archivo)

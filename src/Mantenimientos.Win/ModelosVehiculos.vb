@@ -49,7 +49,7 @@ Public Class ModelosVehiculos
 
         ' GetTempFileName returns a unique path such as tmp1A2B.tmp, so the export goes to
         ' tmp1A2B.tmp_datos.xls.
-        Dim direc As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim direc As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         Me.gvPrincipal.ExportToXls(direc)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with the program associated with .xls.

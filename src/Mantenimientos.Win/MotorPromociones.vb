@@ -105,7 +105,7 @@ Public Class MotorPromociones
     Public Sub Exportar()
         ' Appending a suffix to the temp file name gives a fresh path ending in .xls, for example
         ' "tmp1A2.tmp_MotorPromociones.xls".
-        Dim fileName As String = My.Computer.FileSystem.GetTempFileName().ToString & "_MotorPromociones.xls"
+        Dim fileName As String = My.Computer.FileSystem.GetTempFileName() & "_MotorPromociones.xls"
         gvPrincipal.ExportToXls(fileName)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(fileName)

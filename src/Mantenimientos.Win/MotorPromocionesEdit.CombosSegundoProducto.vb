@@ -270,7 +270,7 @@ Partial Public Class MotorPromocionesEdit
     End Sub
 
     Private Sub btnProductoExportar2_Click(sender As Object, e As EventArgs) Handles btnProductoExportar2.Click
-        Dim tempfile As String = My.Computer.FileSystem.GetTempFileName.ToString() + "_" + cbTipoPromocion.Properties.GetDisplayText(cbTipoPromocion.EditValue) + "_MotorPromocionesProductos2.xlsx"
+        Dim tempfile As String = My.Computer.FileSystem.GetTempFileName + "_" + cbTipoPromocion.Properties.GetDisplayText(cbTipoPromocion.EditValue) + "_MotorPromocionesProductos2.xlsx"
         Me.gvListaProductos2.ExportToXlsx(tempfile)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(tempfile)

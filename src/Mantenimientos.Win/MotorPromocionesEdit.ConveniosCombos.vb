@@ -311,7 +311,7 @@ Partial Public Class MotorPromocionesEdit
     Private Sub btnExportarCombos_Click(sender As Object, e As EventArgs) Handles btnExportarCombos.Click
         ' The file name is the temp name with a suffix appended, so the file lands in the temp
         ' folder. It is then opened with whatever program the system associates with .xls.
-        Dim filename As String = My.Computer.FileSystem.GetTempFileName().ToString + "_MotorPromocionesProductosCombos.xls"
+        Dim filename As String = My.Computer.FileSystem.GetTempFileName() + "_MotorPromocionesProductosCombos.xls"
         ' This exports gvCombos as the view presents it, not TBCombo directly.
         gvCombos.ExportToXls(filename)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

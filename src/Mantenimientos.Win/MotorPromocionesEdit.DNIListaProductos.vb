@@ -147,7 +147,7 @@ Partial Public Class MotorPromocionesEdit
 
         ' GetTempFileName creates an empty .tmp file, and the suffix makes a second, different
         ' path. For example, tmpA1.tmp becomes tmpA1.tmp_MotorPromocionesDNI.xls.
-        Dim destino As String = My.Computer.FileSystem.GetTempFileName.ToString() + "_MotorPromocionesDNI.xls"
+        Dim destino As String = My.Computer.FileSystem.GetTempFileName + "_MotorPromocionesDNI.xls"
         Me.gvDNI.ExportToXls(destino)
 
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
@@ -327,10 +327,10 @@ Partial Public Class MotorPromocionesEdit
         ' An Id of 0 means the promotion has not been saved, so the file name uses the selected
         ' promotion type. Otherwise BE is reloaded and its IDMOTOR and DESCRIPCION are used.
         If Id = 0 Then
-            tempfile = My.Computer.FileSystem.GetTempFileName.ToString() + "_" + cbTipoPromocion.Properties.GetDisplayText(cbTipoPromocion.EditValue) + "_MotorPromocionesProductos.xlsx"
+            tempfile = My.Computer.FileSystem.GetTempFileName + "_" + cbTipoPromocion.Properties.GetDisplayText(cbTipoPromocion.EditValue) + "_MotorPromocionesProductos.xlsx"
         Else
             BE = BL.TraerPorID(Id)
-            tempfile = My.Computer.FileSystem.GetTempFileName.ToString() + "_" + CStr(BE.IDMOTOR) + "_" + BE.DESCRIPCION + "_MotorPromocionesProductos.xlsx"
+            tempfile = My.Computer.FileSystem.GetTempFileName + "_" + CStr(BE.IDMOTOR) + "_" + BE.DESCRIPCION + "_MotorPromocionesProductos.xlsx"
         End If
 
         Me.gvListaProductos.ExportToXlsx(tempfile)

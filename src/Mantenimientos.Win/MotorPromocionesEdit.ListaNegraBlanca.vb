@@ -66,7 +66,7 @@ Partial Public Class MotorPromocionesEdit
 
         ' GetTempFileName creates an empty temp file. Adding the suffix gives a new path beside
         ' it, for example "x.tmp" becomes "x.tmp_MotorPromocionesProductosListaNegra.xls".
-        Dim directory As String = My.Computer.FileSystem.GetTempFileName().ToString + "_MotorPromocionesProductosListaNegra.xls"
+        Dim directory As String = My.Computer.FileSystem.GetTempFileName() + "_MotorPromocionesProductosListaNegra.xls"
         Me.gvListaNegraProductos.ExportToXls(directory)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

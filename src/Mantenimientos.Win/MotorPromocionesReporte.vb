@@ -13,7 +13,7 @@ Public Class MotorPromocionesReporte
     Public Sub Exportar()
         ' GetTempFileName creates an empty file. The export writes a separate file whose name adds
         ' the suffix.
-        Dim nombre = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim nombre = My.Computer.FileSystem.GetTempFileName
         Dim nuevoarchivo = nombre + "_MotorPromociones.xlsx"
         gvPrincipal.ExportToXlsx(nuevoarchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -30,7 +30,7 @@ Public Class MotorPromocionesReporteVentas
         Dim strpath As String
         ' GetTempFileName creates a new empty file on each call, so every export gets a unique
         ' path.
-        strpath = My.Computer.FileSystem.GetTempFileName.ToString + "_MotorPromocionesVentas.xlsx"
+        strpath = My.Computer.FileSystem.GetTempFileName + "_MotorPromocionesVentas.xlsx"
         Me.PivotGridControl1.ExportToXlsx(strpath, optionsXlsx)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(strpath)

@@ -21,7 +21,7 @@ Public Class MotorPromocionesReporteVentas2
         cboSucursal.Properties.DataSource = Sucursal_BL.Lista_CB(False)
     End Sub
     Public Sub Exportar()
-        Dim direcciontemp As String = My.Computer.FileSystem.GetTempFileName.ToString + "_MotorPromociones.xls"
+        Dim direcciontemp As String = My.Computer.FileSystem.GetTempFileName + "_MotorPromociones.xls"
         gvPrincipal.ExportToXls(direcciontemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(direcciontemp)

@@ -51,7 +51,7 @@ Public Class MotorPromocionesReporteVentas2_Detalle
         Dim ruta As String
         ' GetTempFileName creates an empty .tmp file. The export writes to that name plus the
         ' suffix, so each export gets a new path.
-        ruta = My.Computer.FileSystem.GetTempFileName().ToString + "_HistorialProducto.xls"
+        ruta = My.Computer.FileSystem.GetTempFileName() + "_HistorialProducto.xls"
         gvPrincipal.ExportToXls(ruta)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         ' Opens the file with whatever program Windows has associated with .xls.
@@ -60,7 +60,7 @@ Public Class MotorPromocionesReporteVentas2_Detalle
 
     Private Sub btnExportar2_Click(sender As Object, e As EventArgs) Handles btnExportar2.Click
         Dim ruta As String
-        ruta = My.Computer.FileSystem.GetTempFileName().ToString + "_DetalleDocumento.xls"
+        ruta = My.Computer.FileSystem.GetTempFileName() + "_DetalleDocumento.xls"
         gvPrincipal2.ExportToXls(ruta)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         Process.Start(ruta)

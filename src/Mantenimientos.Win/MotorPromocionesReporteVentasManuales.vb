@@ -39,7 +39,7 @@ Public Class MotorPromocionesReporteVentasManuales
 
         ' The export goes to a new path next to the temp file and then opens with the program
         ' associated with .xls.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString() + "_MotorPromociones.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName + "_MotorPromociones.xls"
         gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(archivo)

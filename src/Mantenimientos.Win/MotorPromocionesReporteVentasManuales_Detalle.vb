@@ -34,7 +34,7 @@ Public Class MotorPromocionesReporteVentasManuales_Detalle
     Private Sub btnExportar2_Click(sender As Object, e As EventArgs) Handles btnExportar2.Click
         ' The suffix gives the unique temp name an .xls extension, which Process.Start needs to
         ' open the file in the program associated with that extension.
-        Dim _rutaArchivo As String = My.Computer.FileSystem.GetTempFileName().ToString + "_DetalleDocumento.xls"
+        Dim _rutaArchivo As String = My.Computer.FileSystem.GetTempFileName() + "_DetalleDocumento.xls"
         'exportar
         gvPrincipal2.ExportToXls(_rutaArchivo)
 

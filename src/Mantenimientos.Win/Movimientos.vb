@@ -106,7 +106,7 @@ Partial Public Class Movimientos
     End Sub
 
     Private Sub btnExportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportar.ItemClick
-        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Movimientos.xlsx"
+        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName & "_Movimientos.xlsx"
         gvMovimientos.ExportToXlsx(_fileName)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(_fileName)

@@ -37,7 +37,7 @@ Public Class MovimientosConSaldoCero
         End If
     End Sub
     Public Sub exportar()
-        Dim FileName As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_datos.xls"
+        Dim FileName As String = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         gvPrincipal.ExportToXls(FileName)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(FileName)

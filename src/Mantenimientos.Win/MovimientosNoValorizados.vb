@@ -28,7 +28,7 @@ Public Class MovimientosNoValorizados
     End Sub
 
     Sub exportar()
-        Dim _nombre As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim _nombre As String = My.Computer.FileSystem.GetTempFileName
         ' The suffix gives a new path beside the temp file, and Process.Start opens it with the
         ' program registered for .xls.
         _nombre = _nombre & "_datos.xls"

@@ -47,7 +47,7 @@ Public Class NivelesStockTienda
     Public Sub exportar()
         ' Appending "_datos.xls" gives a path with an Excel extension, so Process.Start opens it
         ' in the program associated with .xls.
-        Dim nombre_archivo = My.Computer.FileSystem.GetTempFileName().ToString & "_datos.xls"
+        Dim nombre_archivo = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         gvPrincipal.ExportToXls(nombre_archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(nombre_archivo)

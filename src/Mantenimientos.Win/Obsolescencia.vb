@@ -88,7 +88,7 @@ Public Class Obsolescencia
     Sub exportar()
         ' Each export gets a new temp-based name, so a sheet still open from an earlier export is
         ' not overwritten.
-        Dim tempFileName As String = My.Computer.FileSystem.GetTempFileName.ToString() & "_datos.xls"
+        Dim tempFileName As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(tempFileName)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(tempFileName)

@@ -156,7 +156,7 @@ Public Class OrdenDesarrollo
         ' The temp name is made unique first and then given a suffix, e.g.
         ' "tmpA1B2.tmp_OrdenDesarrollo.xls", so the .xls extension lets Process.Start open it with
         ' the associated program.
-        rutaAppHome = My.Computer.FileSystem.GetTempFileName().ToString + "_OrdenDesarrollo.xls"
+        rutaAppHome = My.Computer.FileSystem.GetTempFileName() + "_OrdenDesarrollo.xls"
 
         ' The view's print options, such as selected rows only and filter info, also shape this
         ' export.

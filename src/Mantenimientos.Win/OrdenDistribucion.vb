@@ -134,7 +134,7 @@ Public Class OrdenDistribucion
     Private Sub btnExportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExportar.ItemClick
         ' The name is appended to the temp file's path, e.g. "tmpA1.tmp" becomes "tmpA1.tmpGuia de
         ' Remision.xls".
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "Guia de Remision.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName & "Guia de Remision.xls"
         GridView1.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicación especifica", "", My.Resources.ok)
         Process.Start(archivo)

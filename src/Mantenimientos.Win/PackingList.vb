@@ -68,7 +68,7 @@ Public Class PackingList
     Sub exportar()
         ' GetTempFileName creates an empty .tmp file. The export goes to that name plus
         ' "_datos.xls", a separate file, and the .tmp file stays behind.
-        Dim directorio_temp = My.Computer.FileSystem.GetTempFileName().ToString & "_datos.xls"
+        Dim directorio_temp = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         gvPrincipal.ExportToXls(directorio_temp)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' This opens the exported file with whatever program is associated with .xls.

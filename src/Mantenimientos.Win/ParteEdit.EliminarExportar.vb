@@ -107,13 +107,13 @@ Partial Public Class ParteEdit
         If _Codigo_Documento = "007" Then
             ' The document name is appended to a new temp file name, so each export writes to a
             ' different path.
-            Ruta = My.Computer.FileSystem.GetTempFileName.ToString & "Parte de Entrada.xls"
+            Ruta = My.Computer.FileSystem.GetTempFileName & "Parte de Entrada.xls"
         Else
             If _Codigo_Documento = "008" Then
-                Ruta = My.Computer.FileSystem.GetTempFileName.ToString & "Parte de Salida.xls"
+                Ruta = My.Computer.FileSystem.GetTempFileName & "Parte de Salida.xls"
             Else
                 If _Codigo_Documento = "005" Then
-                    Ruta = My.Computer.FileSystem.GetTempFileName.ToString & "Guia de Remision.xls"
+                    Ruta = My.Computer.FileSystem.GetTempFileName & "Guia de Remision.xls"
                 End If
             End If
         End If

@@ -291,15 +291,15 @@ Partial Public Class ParteEditMovInternos_BK
 
             ' GetTempFileName creates its own temp file. The appended name produces a separate
             ' .xls path, so the shell opens the export by extension.
-            fileName = My.Computer.FileSystem.GetTempFileName().ToString() & "Parte de Entrada.xls"
+            fileName = My.Computer.FileSystem.GetTempFileName() & "Parte de Entrada.xls"
 
         ElseIf _Codigo_Documento = "008" Then
 
-            fileName = My.Computer.FileSystem.GetTempFileName().ToString() & "Parte de Salida.xls"
+            fileName = My.Computer.FileSystem.GetTempFileName() & "Parte de Salida.xls"
 
         ElseIf _Codigo_Documento = "005" Then
 
-            fileName = My.Computer.FileSystem.GetTempFileName().ToString() & "Guia de Remision.xls"
+            fileName = My.Computer.FileSystem.GetTempFileName() & "Guia de Remision.xls"
 
         End If
 

@@ -107,7 +107,7 @@ Partial Public Class ParteEntradaDirecta
     Public Sub Exportar()
         ' The added suffix gives the file an .xls extension, which Process.Start needs to open it
         ' in the associated program.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Parte_Entrada_Directa.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName() & "_Parte_Entrada_Directa.xls"
         GridView1.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(archivo)

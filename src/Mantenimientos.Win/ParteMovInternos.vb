@@ -328,7 +328,7 @@ Public Class ParteMovInternos
             ' GetTempFileName creates an empty .tmp file. The export goes to that name with
             ' "_Partes_Entrada.xls" appended, and the file is then opened with its associated
             ' program.
-            FileName = My.Computer.FileSystem.GetTempFileName().ToString() & "_Partes_Entrada.xls"
+            FileName = My.Computer.FileSystem.GetTempFileName() & "_Partes_Entrada.xls"
             Me.GridView1.ExportToXls(FileName)
 
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

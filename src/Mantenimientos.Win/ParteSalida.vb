@@ -258,7 +258,7 @@ Public Class ParteSalida
         Else
             ' The suffix is appended to the temp file name, so the export is a separate file next
             ' to it. It is then opened with the program registered for .xls.
-            Archivo = My.Computer.FileSystem.GetTempFileName().ToString & "_Partes_Salida.xls"
+            Archivo = My.Computer.FileSystem.GetTempFileName() & "_Partes_Salida.xls"
             GridView1.ExportToXls(Archivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Process.Start(Archivo)

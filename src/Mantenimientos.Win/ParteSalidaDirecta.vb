@@ -72,7 +72,7 @@ Partial Public Class ParteSalidaDirecta
     Public Sub Exportar()
         ' The .xls suffix lets Process.Start open the file with the spreadsheet program associated
         ' with that extension.
-        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Parte_Salida_Directa.xls"
+        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName() & "_Parte_Salida_Directa.xls"
         GridView1.ExportToXls(Archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(Archivo)

@@ -148,7 +148,7 @@ Public Class ParteSalidaRecepcion
             GridView1.ExportToXls(System.Configuration.ConfigurationManager.AppSettings("ruta_xls") & Archivo)
             AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", Archivo), "OK", My.Resources.ok)
         Else
-            Archivo = My.Computer.FileSystem.GetTempFileName().ToString & "_Recepcion_Partes_Salida.xls"
+            Archivo = My.Computer.FileSystem.GetTempFileName() & "_Recepcion_Partes_Salida.xls"
             GridView1.ExportToXls(Archivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Process.Start(Archivo)

@@ -211,13 +211,13 @@ Partial Public Class PartesAlmacen
                 ' GetTempFileName creates an empty file and returns its path. The suffix makes a
                 ' second, new path, so a temp path ending in ".tmp" becomes one ending in
                 ' ".tmp_PartesIngreso.xls".
-                Dim vRuta As String = My.Computer.FileSystem.GetTempFileName.ToString + "_PartesIngreso.xls"
+                Dim vRuta As String = My.Computer.FileSystem.GetTempFileName + "_PartesIngreso.xls"
                 GridView2.ExportToXls(vRuta)
                 AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
                 ' Opens the file with the program Windows associates with .xls.
                 System.Diagnostics.Process.Start(vRuta)
             ElseIf GridView3.IsFocusedView = True Then
-                Dim vRuta As String = My.Computer.FileSystem.GetTempFileName.ToString + "_PartesIngreso_Detalles.xls"
+                Dim vRuta As String = My.Computer.FileSystem.GetTempFileName + "_PartesIngreso_Detalles.xls"
                 GridView3.ExportToXls(vRuta)
                 AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
                 System.Diagnostics.Process.Start(vRuta)
@@ -226,12 +226,12 @@ Partial Public Class PartesAlmacen
 
         ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
             If GridView1.IsFocusedView = True Then
-                Dim vRuta As String = My.Computer.FileSystem.GetTempFileName.ToString + "_PartesSalida.xls"
+                Dim vRuta As String = My.Computer.FileSystem.GetTempFileName + "_PartesSalida.xls"
                 GridView1.ExportToXls(vRuta)
                 AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
                 System.Diagnostics.Process.Start(vRuta)
             ElseIf GridView4.IsFocusedView = True Then
-                Dim vRuta As String = My.Computer.FileSystem.GetTempFileName.ToString + "_PartesSalida_Detalles.xls"
+                Dim vRuta As String = My.Computer.FileSystem.GetTempFileName + "_PartesSalida_Detalles.xls"
                 GridView4.ExportToXls(vRuta)
                 AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
                 System.Diagnostics.Process.Start(vRuta)

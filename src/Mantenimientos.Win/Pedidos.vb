@@ -210,7 +210,7 @@ Public Class Pedidos
     Sub Exportar()
         ' The file is written in the Windows temp folder and opened with the program associated
         ' with .xls.
-        Dim temporal As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim temporal As String = My.Computer.FileSystem.GetTempFileName
         Dim fichero As String = temporal & "_Familia_Productos.xls"
         My.Computer.FileSystem.DeleteFile(temporal)
         gvPedidos.ExportToXls(fichero)

@@ -250,7 +250,7 @@ Public Class PedidosComercial
         ' GetTempFileName creates an empty temporary file, deleted once its name is taken. The suffix
         ' makes the export a separate file with an .xls extension, which Process.Start then opens
         ' with its associated program.
-        Dim RutaVacia As String = My.Computer.FileSystem.GetTempFileName().ToString
+        Dim RutaVacia As String = My.Computer.FileSystem.GetTempFileName()
         Dim RutaTmp As String = RutaVacia & "_Familia_Productos.xls"
         My.Computer.FileSystem.DeleteFile(RutaVacia)
 

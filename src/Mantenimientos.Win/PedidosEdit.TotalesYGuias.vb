@@ -388,7 +388,7 @@ Partial Public Class PedidosEdit
 
     Sub Exportar()
         ' The suffix gives a path different from the temp file that GetTempFileName creates.
-        Dim Filtemp As String = My.Computer.FileSystem.GetTempFileName.ToString() + "_Ordenes_Compra.xls"
+        Dim Filtemp As String = My.Computer.FileSystem.GetTempFileName + "_Ordenes_Compra.xls"
         gcPedido.ExportToXls(Filtemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(Filtemp)

@@ -225,7 +225,7 @@ Public Class PedidosOnline
     ''' .xls.
     ''' </summary>
     Public Sub Exportar()
-        Dim rutaVacia As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim rutaVacia As String = My.Computer.FileSystem.GetTempFileName
         Dim rutaArchivo As String = rutaVacia & "_Familia_Productos.xls"
         My.Computer.FileSystem.DeleteFile(rutaVacia)
 

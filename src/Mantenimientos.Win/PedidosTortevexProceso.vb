@@ -144,7 +144,7 @@ Public Class PedidosTortevexProceso
     Sub Exportar()
         ' GetTempFileName creates an empty temp file. The export goes to a new name built from it
         ' with a suffix.
-        Dim NameFile As String = My.Computer.FileSystem.GetTempFileName().ToString + "_Documento.xls"
+        Dim NameFile As String = My.Computer.FileSystem.GetTempFileName() + "_Documento.xls"
         gvVentas.ExportToXls(NameFile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(NameFile)

@@ -86,7 +86,7 @@ Public Class Percepciones
 
         ' GetTempFileName already creates its own temp file. The suffix gives a separate name, so
         ' each export writes a new .xls file.
-        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim Archivo As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(Archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the exported file with whatever program Windows associates with .xls.

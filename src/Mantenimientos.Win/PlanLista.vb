@@ -199,7 +199,7 @@ Public Class PlanLista
         ' The export is written to a new name beside the empty temp file that GetTempFileName
         ' creates. The .xls ending lets Process.Start open it with the program registered for that
         ' type.
-        archivo = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        archivo = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvDetalle.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(archivo)

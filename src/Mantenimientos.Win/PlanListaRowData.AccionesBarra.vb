@@ -35,7 +35,7 @@ Partial Public Class PlanListaRowData
         Dim ruta As String
         ' GetTempFileName gives a unique path. Adding the suffix makes a distinct path ending in
         ' .xls, so Process.Start opens it with the program registered for that extension.
-        ruta = My.Computer.FileSystem.GetTempFileName().ToString & "_datos.xls"
+        ruta = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         '------------------------------------------
         gvDetalle.ExportToXls(ruta)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

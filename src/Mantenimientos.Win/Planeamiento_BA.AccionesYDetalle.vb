@@ -103,7 +103,7 @@ Partial Public Class Planeamiento_BA
     Sub exportar()
         ' GetTempFileName creates a new empty file each call, so appending "_datos.xls" gives
         ' every export its own path.
-        Dim ruta As String = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        Dim ruta As String = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
         gvDetalle.ExportToXls(ruta)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows associates with .xls.

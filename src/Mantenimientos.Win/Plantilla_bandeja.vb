@@ -74,7 +74,7 @@ Public Class Plantilla_bandeja
     Public Sub exportar()
         ' The workbook is written to the temp folder and opened with whatever program handles
         ' .xls.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString() & "_datos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(archivo)

@@ -25,7 +25,7 @@ Public Class ProcesamientoSCOC
 
         ' The suffix is appended to the temp name, so a new .xls file is written next to the empty
         ' temp file.
-        Dim direcTmp As String = My.Computer.FileSystem.GetTempFileName.ToString + "_datos" + ".xls"
+        Dim direcTmp As String = My.Computer.FileSystem.GetTempFileName + "_datos" + ".xls"
         gvPrincipal.ExportToXls(direcTmp)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)

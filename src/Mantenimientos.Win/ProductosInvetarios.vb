@@ -741,7 +741,7 @@ Public Class ProductosInvetarios
     Sub Exportar()
         ' GetTempFileName creates an empty .tmp file. The export goes to a second file named after
         ' it, with "_Productos.xls" appended.
-        Dim SaveFile As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xls"
+        Dim SaveFile As String = My.Computer.FileSystem.GetTempFileName & "_Productos.xls"
         gvProductos.ExportToXls(SaveFile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(SaveFile)

@@ -442,7 +442,7 @@ Public Class ProductosListaPrecios
         Dim Todo As String
         ' The export goes to a new file named after the temp file plus a suffix, and Process.Start
         ' opens it with the associated program.
-        Todo = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xls"
+        Todo = My.Computer.FileSystem.GetTempFileName & "_Productos.xls"
         GridView1.ExportToXls(Todo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(Todo)

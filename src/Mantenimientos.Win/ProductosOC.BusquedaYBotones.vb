@@ -215,7 +215,7 @@ Partial Public Class ProductosOC
     Sub Exportar()
         ' GetTempFileName creates an empty file. The suffix is appended to its name, so the export
         ' goes to a separate path next to it.
-        Dim tempfilename As String = My.Computer.FileSystem.GetTempFileName.ToString & "EntregaConOC.xls"
+        Dim tempfilename As String = My.Computer.FileSystem.GetTempFileName & "EntregaConOC.xls"
         If gvCabecera.IsFocusedView Then
             gvCabecera.ExportToXls(tempfilename)
         ElseIf gvCabeceraH.IsFocusedView Then

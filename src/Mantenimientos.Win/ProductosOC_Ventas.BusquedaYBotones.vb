@@ -151,7 +151,7 @@ Partial Public Class ProductosOC_Ventas
 
         ' The .xls name is appended to a fresh temp file name, so each export writes to a new
         ' path.
-        Dim archivo_temporal As String = My.Computer.FileSystem.GetTempFileName().ToString & "EntregaConOC.xls"
+        Dim archivo_temporal As String = My.Computer.FileSystem.GetTempFileName() & "EntregaConOC.xls"
 
         If Me.gvCabecera.IsFocusedView Then
             Me.gvCabecera.ExportToXls(archivo_temporal)

@@ -71,7 +71,7 @@ Public Class ProductosProceso
     Public Sub exportar()
         ' The file name is the temporary name plus a suffix, e.g. tmp1A2.tmp_datos.xls. The export
         ' goes to that new path.
-        Dim sArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim sArchivo As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(sArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.

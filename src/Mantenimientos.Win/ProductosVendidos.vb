@@ -182,7 +182,7 @@ Public Class ProductosVendidos
 
                 ' GetTempFileName creates an empty file; the export goes to that name plus a
                 ' suffix, and the new file is then opened with its associated program.
-                rutaArchivoXLS = My.Computer.FileSystem.GetTempFileName().ToString + "_ProductosVendidos_Resumen.xls"
+                rutaArchivoXLS = My.Computer.FileSystem.GetTempFileName() + "_ProductosVendidos_Resumen.xls"
                 GridView2.ExportToXls(rutaArchivoXLS)
                 AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
 
@@ -195,7 +195,7 @@ Public Class ProductosVendidos
                 AlertControl1.Show(Me, "Exportar a Excel", String.Format("Archivo Excel {0} ha sido creado.", rutaArchivoXLS2), "OK", My.Resources.ok)
             Else
 
-                rutaArchivoXLS2 = My.Computer.FileSystem.GetTempFileName().ToString + "_ProductosVendidos_Detallado.xls"
+                rutaArchivoXLS2 = My.Computer.FileSystem.GetTempFileName() + "_ProductosVendidos_Detallado.xls"
                 GridView1.ExportToXls(rutaArchivoXLS2)
                 AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
 

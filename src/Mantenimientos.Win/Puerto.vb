@@ -62,7 +62,7 @@ Public Class Puerto
     Public Sub exportar()
         ' A fresh temp name per call keeps exports from overwriting each other; Process.Start
         ' opens the file with the app tied to .xls.
-        Dim pathTempExcel As String = My.Computer.FileSystem.GetTempFileName().ToString + "_datos.xls"
+        Dim pathTempExcel As String = My.Computer.FileSystem.GetTempFileName() + "_datos.xls"
         gvPrincipal.ExportToXls(pathTempExcel)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(pathTempExcel)

@@ -63,7 +63,7 @@ Public Class PuntosVencidos
 
     Sub exportar()
         Dim archivo_xml As String
-        archivo_xml = My.Computer.FileSystem.GetTempFileName.ToString & "_Analisis_de_Puntos.xls"
+        archivo_xml = My.Computer.FileSystem.GetTempFileName & "_Analisis_de_Puntos.xls"
         gcPuntos.ExportToXls(archivo_xml)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(archivo_xml)

@@ -123,7 +123,7 @@ Public Class RankingClientes
             Else
                 ' GetTempFileName creates an empty .tmp file. The export goes to that name plus a
                 ' suffix, and is then opened with the program associated with .xls.
-                file = My.Computer.FileSystem.GetTempFileName.ToString & "_Ranking_x_Cliente.xls"
+                file = My.Computer.FileSystem.GetTempFileName & "_Ranking_x_Cliente.xls"
                 GridView2.ExportToXls(file)
                 AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
                 System.Diagnostics.Process.Start(file)
@@ -135,7 +135,7 @@ Public Class RankingClientes
                 GridView1.ExportToXls(System.Configuration.ConfigurationManager.AppSettings("ruta_xls") & file)
                 AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel " & file & " ha sido creado.", "OK", My.Resources.ok)
             Else
-                file = My.Computer.FileSystem.GetTempFileName.ToString & "_Ranking_x_Cliente_Detallado.xls"
+                file = My.Computer.FileSystem.GetTempFileName & "_Ranking_x_Cliente_Detallado.xls"
                 GridView1.ExportToXls(file)
                 AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
                 System.Diagnostics.Process.Start(file)

@@ -215,12 +215,12 @@ Public Class RankingProductos
         If Not gcDetalle.ContainsFocus Then
             ' GetTempFileName creates an empty temp file, and the suffix makes a separate path
             ' beside it for the export.
-            Dim XLS As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Ranking_Productos.xls"
+            Dim XLS As String = My.Computer.FileSystem.GetTempFileName() & "_Ranking_Productos.xls"
             gvProductos.ExportToXls(XLS)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(XLS)
         Else
-            Dim XLS As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Ranking_Productos.xls"
+            Dim XLS As String = My.Computer.FileSystem.GetTempFileName() & "_Ranking_Productos.xls"
             gcDetalle.ExportToXls(XLS)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(XLS)

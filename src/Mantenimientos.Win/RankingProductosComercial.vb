@@ -327,7 +327,7 @@ Public Class RankingProductosComercial
         Else
             ' GetTempFileName creates an empty temp file, and the export goes to a second file
             ' whose name is that path plus a suffix.
-            excel_nombre = My.Computer.FileSystem.GetTempFileName.ToString() & "_Ranking_Ventas.xls"
+            excel_nombre = My.Computer.FileSystem.GetTempFileName & "_Ranking_Ventas.xls"
             Me.GridView1.ExportToXls(excel_nombre)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Process.Start(excel_nombre)

@@ -308,7 +308,7 @@ Public Class RankingProveedor
     Public Sub Exportar()
         Dim TempFile As String
         ' A new temp name per export, so earlier exports are never overwritten.
-        TempFile = My.Computer.FileSystem.GetTempFileName.ToString & "_RankingProveedor.xls"
+        TempFile = My.Computer.FileSystem.GetTempFileName & "_RankingProveedor.xls"
         ' Exports whichever grid has focus. If neither grid has focus, nothing is written.
         If gvProveedor.IsFocusedView Then
             gvProveedor.ExportToXls(TempFile)

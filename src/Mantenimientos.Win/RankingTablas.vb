@@ -140,7 +140,7 @@ Public Class RankingTablas
         ' GetTempFileName creates an empty file, and the export goes to that name plus
         ' "_Tablas.xls". For example, tmp1A2B.tmp becomes tmp1A2B.tmp_Tablas.xls, so each export
         ' makes a new file.
-        Dim strNombreArchivo As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Tablas.xls"
+        Dim strNombreArchivo As String = My.Computer.FileSystem.GetTempFileName() & "_Tablas.xls"
         Me.gvProveedor.ExportToXls(strNombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.

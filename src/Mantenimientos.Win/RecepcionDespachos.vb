@@ -278,7 +278,7 @@ Public Class RecepcionDespachos
         Else
             ' GetTempFileName creates an empty .tmp file. The export goes to that name plus a
             ' suffix, e.g. "tmp1A2B.tmp_Partes_Entrada.xls", and the .tmp file itself stays empty.
-            sFile = My.Computer.FileSystem.GetTempFileName().ToString & "_Partes_Entrada.xls"
+            sFile = My.Computer.FileSystem.GetTempFileName() & "_Partes_Entrada.xls"
             gvDocumentos.ExportToXls(sFile)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(sFile)

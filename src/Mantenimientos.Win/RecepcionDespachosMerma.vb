@@ -297,7 +297,7 @@ Public Class RecepcionDespachosMerma
         Else
             ' GetTempFileName creates an empty temp file. The export goes to a second file whose
             ' name adds the suffix, which is then opened with the program registered for .xls.
-            Dim sArchivoTemporal As String = My.Computer.FileSystem.GetTempFileName.ToString() & "_Partes_Entrada.xls"
+            Dim sArchivoTemporal As String = My.Computer.FileSystem.GetTempFileName & "_Partes_Entrada.xls"
             gvDocumentos.ExportToXls(sArchivoTemporal)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(sArchivoTemporal)

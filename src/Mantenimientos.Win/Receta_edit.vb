@@ -133,7 +133,7 @@ Public Class Receta_edit
     Sub Exportar()
         ' The added suffix gives an .xls path, so Process.Start opens the file with the program
         ' associated with that extension.
-        Dim nomarchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Receta.xls"
+        Dim nomarchivo As String = My.Computer.FileSystem.GetTempFileName & "_Receta.xls"
         gvReceta.ExportToXls(nomarchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(nomarchivo)

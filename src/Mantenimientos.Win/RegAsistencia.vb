@@ -168,7 +168,7 @@ Public Class RegAsistencia
     End Sub
 
     Sub Exportar()
-        Dim RutaArchivoTemp As String = My.Computer.FileSystem.GetTempFileName().ToString & "_RegAsistencia.xls"
+        Dim RutaArchivoTemp As String = My.Computer.FileSystem.GetTempFileName() & "_RegAsistencia.xls"
         GridView1.ExportToXls(RutaArchivoTemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(RutaArchivoTemp)

@@ -112,7 +112,7 @@ Partial Public Class RegAsistencias
         Dim Almacenamiento As String
         ' Appending a suffix to the temp name gives a path ending in .xlsx, so Process.Start opens
         ' it with the program registered for that extension.
-        Almacenamiento = My.Computer.FileSystem.GetTempFileName.ToString & "_RegAsistencia.xlsx"
+        Almacenamiento = My.Computer.FileSystem.GetTempFileName & "_RegAsistencia.xlsx"
 
         Dim options As New DevExpress.XtraPrinting.XlsxExportOptionsEx()
         ' Only the pivot export uses these options.

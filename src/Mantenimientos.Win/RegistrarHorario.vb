@@ -88,7 +88,7 @@ Public Class RegistrarHorario
     Dim nombreArchivoTemporal As String
     ' The ".xls" suffix lets Process.Start open the export in the spreadsheet program tied to that
     ' extension.
-    nombreArchivoTemporal = My.Computer.FileSystem.GetTempFileName().ToString() + "_RegistrarHorario.xls"
+    nombreArchivoTemporal = My.Computer.FileSystem.GetTempFileName() + "_RegistrarHorario.xls"
     GridView1.ExportToXls(nombreArchivoTemporal)
     AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
     System.Diagnostics.Process.Start(nombreArchivoTemporal)

@@ -67,7 +67,7 @@ Public Class RegistroDocumentos
     Public Sub exportar()
         ' The suffix is appended after the temp name so the path ends in .xls, which Process.Start
         ' needs to pick the spreadsheet program.
-        Dim rutaAcrhivo As String = My.Computer.FileSystem.GetTempFileName().ToString + "_RegistroDocumentos.xls"
+        Dim rutaAcrhivo As String = My.Computer.FileSystem.GetTempFileName() + "_RegistroDocumentos.xls"
         gvPrincipal.ExportToXls(rutaAcrhivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
 

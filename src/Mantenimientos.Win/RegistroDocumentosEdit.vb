@@ -307,7 +307,7 @@ Public Class RegistroDocumentosEdit
     Public Sub Exportar(ByVal Gv As DevExpress.XtraGrid.GridControl)
         ' The suffix is appended to the temp file's full name, giving a path such as
         ' "tmp1A2.tmp_importacion.xls". The file is then opened with its associated application.
-        Dim fichero As String = My.Computer.FileSystem.GetTempFileName.ToString + "_importacion.xls"
+        Dim fichero As String = My.Computer.FileSystem.GetTempFileName + "_importacion.xls"
         Gv.ExportToXls(fichero)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(fichero)

@@ -35,7 +35,7 @@ Public Class ReporteImportacionesGeneral
 
         ' The .xlsx suffix lets Process.Start open the file with the program registered for Excel
         ' files.
-        Dim strArchivo = My.Computer.FileSystem.GetTempFileName.ToString + "_ImportacionesGeneral.xlsx"
+        Dim strArchivo = My.Computer.FileSystem.GetTempFileName + "_ImportacionesGeneral.xlsx"
         gvPrincipal.ExportToXlsx(strArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(strArchivo)

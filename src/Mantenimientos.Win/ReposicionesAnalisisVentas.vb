@@ -48,7 +48,7 @@ Public Class ReposicionesAnalisisVentas
 
         ' GetTempFileName creates a new empty file and returns its path, so appending the
         ' suffix gives every export a distinct .xlsx path next to it.
-        archivo = My.Computer.FileSystem.GetTempFileName.ToString & "_ReposicionesAnalisisVentas.xlsx"
+        archivo = My.Computer.FileSystem.GetTempFileName & "_ReposicionesAnalisisVentas.xlsx"
         gvAnalisisVentas.ExportToXlsx(archivo)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

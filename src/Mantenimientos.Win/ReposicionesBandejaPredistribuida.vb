@@ -167,7 +167,7 @@ Public Class ReposicionesBandejaPredistribuida
         ' GetTempFileName creates an empty .tmp file; the suffix yields a separate path, such as
         ' "tmpA1B2.tmp_Lista_Transferencias.xlsx", and Process.Start opens it in the associated
         ' program.
-        Dim ruta As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Lista_Transferencias.xlsx"
+        Dim ruta As String = My.Computer.FileSystem.GetTempFileName & "_Lista_Transferencias.xlsx"
         GridView1.ExportToXlsx(ruta)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(ruta)
@@ -309,7 +309,7 @@ Public Class ReposicionesBandejaPredistribuida
     End Sub
     Private Sub btnExportaDetalle_Click(sender As System.Object, e As System.EventArgs) Handles btnExportaDetalle.Click
         ' The detail grid is exported in the older .xls format, unlike the header list.
-        Dim ruta As String = My.Computer.FileSystem.GetTempFileName.ToString & "_detalle_Transferencias.xls"
+        Dim ruta As String = My.Computer.FileSystem.GetTempFileName & "_detalle_Transferencias.xls"
         GridView3.ExportToXls(ruta)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(ruta)

@@ -122,7 +122,7 @@ Public Class ReposicionesCubicajeLocal
     Sub Exportar()
         ' Adding the suffix to a new temp name gives a fresh path ending in .xls. Process.Start
         ' then opens it with the program registered for that extension.
-        Dim nameExcel As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Cajas_Chicas.xls"
+        Dim nameExcel As String = My.Computer.FileSystem.GetTempFileName & "_Cajas_Chicas.xls"
         GridView2.ExportToXls(nameExcel)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(nameExcel)

@@ -952,7 +952,7 @@ Public Class ReposicionesImportar
 
         ' The current TB is exported under a fresh temporary name so earlier exports are not
         ' overwritten.
-        fileName = My.Computer.FileSystem.GetTempFileName.ToString & "_Plantilla_Transferencias.xlsx"
+        fileName = My.Computer.FileSystem.GetTempFileName & "_Plantilla_Transferencias.xlsx"
 
 
         GridView1.ExportToXlsx(fileName)

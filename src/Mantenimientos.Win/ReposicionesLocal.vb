@@ -130,7 +130,7 @@ Public Class ReposicionesLocal
     Sub Exportar()
         ' GetTempFileName creates an empty file. The suffix names a separate file next to it, and
         ' the .xls extension lets Process.Start open it in the registered program.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Reposiciones_Local.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName & "_Reposiciones_Local.xls"
 
         GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

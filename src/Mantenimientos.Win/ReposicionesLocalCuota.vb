@@ -119,7 +119,7 @@ Public Class ReposicionesLocalCuota
         Dim sFile As String
         ' The suffix makes a new path beside the temporary file, and its .xlsx ending lets
         ' Process.Start open it in the spreadsheet program.
-        sFile = My.Computer.FileSystem.GetTempFileName().ToString & "_Reposiciones_Local.xlsx"
+        sFile = My.Computer.FileSystem.GetTempFileName() & "_Reposiciones_Local.xlsx"
         'Se manda llamar al método ExportToXlsx pasándole como parámetro el nombre del archivo
         'temporal que creará
         GridView2.ExportToXlsx(sFile)

@@ -115,7 +115,7 @@ Public Class ReposicionesParametros
         ' Adding the suffix gives a new path beside the temporary file, for example
         ' "tmp1A2.tmp_Reposiciones_Parametros.xls". The .xls ending lets Process.Start open it
         ' with the spreadsheet program.
-        Dim filePath As String = My.Computer.FileSystem.GetTempFileName().ToString + "_Reposiciones_Parametros.xls"
+        Dim filePath As String = My.Computer.FileSystem.GetTempFileName() + "_Reposiciones_Parametros.xls"
         GridView2.ExportToXls(filePath)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(filePath)

@@ -112,7 +112,7 @@ Public Class ReposicionesPlantillaCurvas
     Sub Exportar()
         ' The suffix gives a path such as "tmpA1.tmp_Plantilla_Curvas.xls", so the file ends in
         ' .xls and Process.Start opens it with the program registered for that extension.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Plantilla_Curvas.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName & "_Plantilla_Curvas.xls"
         GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(archivo)

@@ -104,7 +104,7 @@ Public Class ReposicionesTipo
 
         ' GetTempFileName creates an empty temp file; the suffix gives a new path ending in .xls,
         ' so Process.Start opens it with the program associated with that type.
-        Dim Filename As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_Reposiciones_Local.xls"
+        Dim Filename As String = My.Computer.FileSystem.GetTempFileName() + "_Reposiciones_Local.xls"
         GridView2.ExportToXls(Filename)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(Filename)

@@ -212,7 +212,7 @@ Public Class ReposicionesTransferencias
         ' GetTempFileName creates an empty temp file. The suffix makes a second, distinct path,
         ' and the empty file is left behind. Process.Start opens the file with its associated
         ' program.
-        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Lista_Transferencias.xlsx"
+        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName & "_Lista_Transferencias.xlsx"
         GridView1.ExportToXlsx(NombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(NombreArchivo)
@@ -387,7 +387,7 @@ Public Class ReposicionesTransferencias
 
     Private Sub btnExportaDetalle_Click(sender As Object, e As EventArgs) Handles btnExportaDetalle.Click
         ' The detail export uses the older .xls format, while the list uses .xlsx.
-        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_detalle_Transferencias.xls"
+        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName & "_detalle_Transferencias.xls"
         GridView3.ExportToXls(NombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(NombreArchivo)

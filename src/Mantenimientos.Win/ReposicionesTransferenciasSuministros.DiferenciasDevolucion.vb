@@ -15,7 +15,7 @@ Partial Public Class ReposicionesTransferenciasSuministros
         ' GetTempFileName creates an empty .tmp file. Appending the suffix gives a different name,
         ' so the export goes to a new file next to it, e.g.
         ' "tmp1A2B.tmp_detalle_Transferencias.xls".
-        Dim archivo = My.Computer.FileSystem.GetTempFileName().ToString() & "_detalle_Transferencias.xls"
+        Dim archivo = My.Computer.FileSystem.GetTempFileName() & "_detalle_Transferencias.xls"
 
 
         GridView3.ExportToXls(archivo)

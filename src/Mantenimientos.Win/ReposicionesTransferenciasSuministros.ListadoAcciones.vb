@@ -198,7 +198,7 @@ Partial Public Class ReposicionesTransferenciasSuministros
 
         ' The suffix makes the name end in .xlsx, so Process.Start opens it with the program
         ' registered for that extension.
-        TempFile = My.Computer.FileSystem.GetTempFileName.ToString() & "_Lista_Transferencias.xlsx"
+        TempFile = My.Computer.FileSystem.GetTempFileName & "_Lista_Transferencias.xlsx"
         GridView1.ExportToXlsx(TempFile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(TempFile)

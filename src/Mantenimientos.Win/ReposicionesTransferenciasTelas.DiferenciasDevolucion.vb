@@ -8,7 +8,7 @@ Partial Public Class ReposicionesTransferenciasTelas
     Private Sub btnExportaDetalle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportaDetalle.Click
         ' GetTempFileName creates an empty temp file. The added suffix gives a new name next to
         ' it, for example "tmpAB12.tmp_detalle_Transferencias.xls".
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString + "_detalle_Transferencias.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName() + "_detalle_Transferencias.xls"
         GridView3.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the exported file with the program associated with .xls.

@@ -213,7 +213,7 @@ Partial Public Class ReposicionesTransferenciasTelas
     Sub Exportar()
         ' GetTempFileName creates an empty temporary file. Adding the suffix gives a separate
         ' path, so the export writes a new .xlsx file beside it.
-        Dim NomArchivoTemp As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Lista_Transferencias.xlsx"
+        Dim NomArchivoTemp As String = My.Computer.FileSystem.GetTempFileName & "_Lista_Transferencias.xlsx"
         GridView1.ExportToXlsx(NomArchivoTemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xlsx.

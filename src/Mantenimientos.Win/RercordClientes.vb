@@ -219,7 +219,7 @@ Public Class RercordClientes
     Public Sub exportar()
         ' GetTempFileName creates an empty .tmp file. The suffix makes the export a different file
         ' next to it, named after the salesperson.
-        Dim filename_temp As String = My.Computer.FileSystem.GetTempFileName.ToString() + "_comision_" & cboVendedor.Descripcion & ".xls"
+        Dim filename_temp As String = My.Computer.FileSystem.GetTempFileName + "_comision_" & cboVendedor.Descripcion & ".xls"
         gcComisiones.ExportToXls(filename_temp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "", My.Resources.ok)
         ' Opens the file with whatever program is registered for .xls.

@@ -202,7 +202,7 @@ Public Class RercordVendedores
         Dim vendedor As String = Replace(cboVendedor.Descripcion, "*", "")
         ' GetTempFileName creates an empty file and returns its path. The appended suffix gives a
         ' separate path ending in .xls, and the created file is left in place.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_comision_" + vendedor + ".xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName + "_comision_" + vendedor + ".xls"
         Me.gcComisiones.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "", My.Resources.ok)
         ' Opens the file with whatever application is associated with .xls.

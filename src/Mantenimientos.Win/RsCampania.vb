@@ -38,7 +38,7 @@ Public Class RsCampania
 
     Sub exportar()
         ' The suffix gives a new file name, e.g. "tmp1A2.tmp" becomes "tmp1A2.tmp_datos.xls".
-        Dim name_tmp As String = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        Dim name_tmp As String = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
         Me.gvPrincipal.ExportToXls(name_tmp)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(name_tmp)

@@ -48,7 +48,7 @@ Public Class RsPersona
     Sub exportar()
         ' GetTempFileName only supplies a unique base name; the export is written to a separate
         ' file, that name plus "_datos.xls".
-        Dim file As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_datos.xls"
+        Dim file As String = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         gvPrincipal.ExportToXls(file)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(file)

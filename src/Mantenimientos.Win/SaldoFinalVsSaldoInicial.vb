@@ -26,7 +26,7 @@ Public Class SaldoFinalVsSaldoInicial
 
         ' The suffix gives a new path next to the temp file, and Process.Start opens it with the
         ' associated program.
-        Dim fileName As String = My.Computer.FileSystem.GetTempFileName.ToString() + "_datos.xlsx"
+        Dim fileName As String = My.Computer.FileSystem.GetTempFileName + "_datos.xlsx"
         gvPrincipal.ExportToXlsx(fileName)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(fileName)

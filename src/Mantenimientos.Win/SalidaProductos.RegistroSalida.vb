@@ -506,7 +506,7 @@ Partial Public Class SalidaProductos
     Public Sub Exportar()
         ' GetTempFileName creates a temp file, and the suffix is appended to its full name, e.g.
         ' "tmp1A.tmp_Salida_Mercaderia.xls".
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Salida_Mercaderia.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName & "_Salida_Mercaderia.xls"
         GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with the program associated with .xls.

@@ -49,7 +49,7 @@ Public Class SeguimientoSC
     Sub exportar()
         ' GetTempFileName returns a unique path. Appending "_datos.xls" gives the export an .xls
         ' extension, so Process.Start opens it with the program associated with spreadsheets.
-        Dim tmpName As String = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        Dim tmpName As String = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
         gvSolicitudes.ExportToXls(tmpName)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(tmpName)

@@ -200,7 +200,7 @@ Public Class SeguimientoTransferencias
     Public Sub exportar()
         ' GetTempFileName creates an empty .tmp file and the suffix makes a new path beside it.
         ' Each export writes its own file and leaves that .tmp behind.
-        Dim xls = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim xls = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(xls)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(xls)

@@ -194,7 +194,7 @@ Public Class SkuClientes
         ' Appending to the temp name gives a path ending in ".xls", e.g. "tmp5A.tmp" becomes
         ' "tmp5A.tmpskuCliente.xls", so Process.Start opens it with the program registered for
         ' Excel files.
-        NombreArchivo = My.Computer.FileSystem.GetTempFileName.ToString + "skuCliente.xls"
+        NombreArchivo = My.Computer.FileSystem.GetTempFileName + "skuCliente.xls"
         gcSku.ExportToXls(NombreArchivo)
         Me.AlertControl1.Show(Me, _
                "Exportar a Excel", _

@@ -155,7 +155,7 @@ Partial Public Class SolicitudProducto
 		Dim tempfile As String
 		' GetTempFileName creates an empty ".tmp" file. The export goes to that name plus
 		' "_Productos.xls", so the empty file stays in the temp folder.
-		tempfile = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xls"
+		tempfile = My.Computer.FileSystem.GetTempFileName & "_Productos.xls"
 		GridView1.ExportToXls(tempfile)
 		AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
 		' The file opens in whatever program is associated with .xls.

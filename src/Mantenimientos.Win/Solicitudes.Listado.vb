@@ -345,7 +345,7 @@ Partial Public Class Solicitudes
     Sub Exportar()
         ' GetTempFileName creates an empty .tmp file. The suffix gives a separate path that
         ' ExportToXls writes to.
-        Dim temp As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Solicitudes.xls"
+        Dim temp As String = My.Computer.FileSystem.GetTempFileName + "_Solicitudes.xls"
         '----Crea un archivo temporal
         Me.BandedGridView1.ExportToXls(temp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

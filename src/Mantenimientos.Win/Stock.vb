@@ -165,7 +165,7 @@ Public Class Stock
                 ' The suffix goes after the temp name, so the export is a separate file from the
                 ' one GetTempFileName creates. It is then opened with the program associated with
                 ' .xls.
-                Archivo = My.Computer.FileSystem.GetTempFileName().ToString + "_ExistenciasCriterios_Productos.xls"
+                Archivo = My.Computer.FileSystem.GetTempFileName() + "_ExistenciasCriterios_Productos.xls"
                 GridView1.ExportToXls(Archivo)
                 AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
                 System.Diagnostics.Process.Start(Archivo)

@@ -92,7 +92,7 @@ Public Class StockConListaPrecios
         Else
             ' GetTempFileName creates an empty .tmp file, and the suffix makes a separate .xls
             ' path beside it.
-            strRutaTemporal = My.Computer.FileSystem.GetTempFileName().ToString()
+            strRutaTemporal = My.Computer.FileSystem.GetTempFileName()
             nombreArchivo = strRutaTemporal + "_AnalisisMovimientos.xls"
             PivotGridControl1.ExportToXls(nombreArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

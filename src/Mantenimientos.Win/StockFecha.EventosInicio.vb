@@ -115,7 +115,7 @@ Partial Public Class StockFecha
             ' The .xlsx name is appended to a new temp file name, so it is a separate file next to
             ' that placeholder. It is then opened with whatever program Windows associates with
             ' .xlsx.
-            nameFile = My.Computer.FileSystem.GetTempFileName().ToString & "_StockFecha_Productos.xlsx"
+            nameFile = My.Computer.FileSystem.GetTempFileName() & "_StockFecha_Productos.xlsx"
             GridView1.ExportToXlsx(nameFile)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(nameFile)

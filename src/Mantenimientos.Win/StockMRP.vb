@@ -179,7 +179,7 @@ Public Class StockMRP
         Dim temporal As String
         ' The suffix is appended to the temp file name, so the export is written to a separate
         ' file next to it.
-        temporal = My.Computer.FileSystem.GetTempFileName().ToString + "_Stocks.xls"
+        temporal = My.Computer.FileSystem.GetTempFileName() + "_Stocks.xls"
         Me.GridView1.ExportToXls(temporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with the program Windows associates with .xls.

@@ -79,7 +79,7 @@ Public Class Sucursales
         ' The temp name is a file that already exists; appending "_datos.xls" gives a new path,
         ' e.g. "tmp5.tmp" becomes "tmp5.tmp_datos.xls". Process.Start then opens it with the
         ' program associated with .xls.
-        Dim NombreArchivo = (My.Computer.FileSystem.GetTempFileName).ToString & "_datos.xls"
+        Dim NombreArchivo = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(NombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         System.Diagnostics.Process.Start(NombreArchivo)

@@ -69,7 +69,7 @@ Public Class SysParametros
     Sub exportar()
         ' GetTempFileName creates its own .tmp file. The suffix gives a separate path ending in
         ' .xls so Process.Start opens it with the program registered for that extension.
-        Dim temporal As String = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        Dim temporal As String = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
         gvPrincipal.ExportToXls(temporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(temporal)

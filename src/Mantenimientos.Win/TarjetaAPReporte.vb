@@ -21,7 +21,7 @@ Public Class TarjetaAPReporte
         Dim _Archivo As String
         ' The .xlsx suffix makes Process.Start open the file with the program registered for Excel
         ' files.
-        _Archivo = My.Computer.FileSystem.GetTempFileName().ToString() + "_PagoTienda.xlsx"
+        _Archivo = My.Computer.FileSystem.GetTempFileName() + "_PagoTienda.xlsx"
         'Exportar Grilla
         Me.gvPrincipal.ExportToXlsx(_Archivo)
 

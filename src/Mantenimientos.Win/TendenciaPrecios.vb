@@ -112,7 +112,7 @@ Public Class TendenciaPrecios
     Sub Exportar()
         ' GetTempFileName yields a new name each call, so the appended suffix gives one new .xls
         ' file per export and earlier exports are never overwritten.
-        Dim nomArchivoTemp As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xls"
+        Dim nomArchivoTemp As String = My.Computer.FileSystem.GetTempFileName & "_Productos.xls"
         gvTendencia.ExportToXls(nomArchivoTemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(nomArchivoTemp)

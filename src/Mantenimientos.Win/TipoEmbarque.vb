@@ -97,7 +97,7 @@ Public Class TipoEmbarque
 
         ' A new temp name makes each export a separate file, which then opens in the program
         ' associated with .xls.
-        Dim path As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim path As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(path)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(path)

@@ -307,7 +307,7 @@ Partial Public Class TipoNotaCredito
 
         ' The path ends in .xls, so Process.Start opens it with whatever program is registered for
         ' that extension.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Documentos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName & "_Documentos.xls"
         BandedGridView1.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(archivo)

@@ -112,7 +112,7 @@ Public Class TipoPromocion
 
         ' The "_datos.xls" suffix makes a separate file name, so Process.Start opens it with the
         ' program registered for .xls.
-        Dim fname As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim fname As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         Me.gvPrincipal.ExportToXls(fname)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(fname)

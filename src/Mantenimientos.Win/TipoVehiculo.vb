@@ -46,7 +46,7 @@ Public Class TipoVehiculo
     Public Sub exportar()
         ' Appending "_datos.xls" gives the path an .xls extension, so Process.Start opens it with
         ' the program associated with that extension.
-        Dim temporal As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim temporal As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(temporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Diagnostics.Process.Start(temporal)

@@ -111,7 +111,7 @@ Public Class Topes
         If Me.gcProductos.Visible Then
             ' GetTempFileName creates its own empty .tmp file, and the suffix makes a second file.
             ' Process.Start opens that second file with whatever program is associated with .xls.
-            Dim Ruta_Temporal = My.Computer.FileSystem.GetTempFileName().ToString() + "_ExistenciasCriterios_Productos.xls"
+            Dim Ruta_Temporal = My.Computer.FileSystem.GetTempFileName() + "_ExistenciasCriterios_Productos.xls"
             Me.gvProductos.ExportToXls(Ruta_Temporal)
             AlertControl1.Show(Me, "Exportar a Excel",
                                "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -297,7 +297,7 @@ Public Class TranAcuerdoProveedorProducto
     Sub Exportar()
         ' The export goes to a separate file named after a new temp file name, then opens with its
         ' associated program.
-        Dim Archivo As String = String.Concat(My.Computer.FileSystem.GetTempFileName.ToString, "_Productos.xls")
+        Dim Archivo As String = String.Concat(My.Computer.FileSystem.GetTempFileName, "_Productos.xls")
         GridView1.ExportToXls(Archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(Archivo)

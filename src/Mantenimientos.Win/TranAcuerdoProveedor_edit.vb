@@ -327,7 +327,7 @@ Public Class TranAcuerdoProveedor_edit
     Sub Exportar()
         ' The appended suffix gives the file an .xls extension, so Process.Start opens it with the
         ' program associated with .xls files.
-        Dim fic As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Productos.xls"
+        Dim fic As String = My.Computer.FileSystem.GetTempFileName() & "_Productos.xls"
         Me.GridView1.ExportToXls(fic)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(fic)

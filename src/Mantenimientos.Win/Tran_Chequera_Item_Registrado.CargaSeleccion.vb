@@ -138,7 +138,7 @@ Partial Public Class Tran_Chequera_Item_Registrado
     Public Sub Exportar()
         ' Appends a suffix to the temp file name, for example tmp1A.tmp becomes
         ' tmp1A.tmp_No_Registrados.xls.
-        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_No_Registrados.xls"
+        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName & "_No_Registrados.xls"
         BandedGridView1.ExportToXls(NombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(NombreArchivo)

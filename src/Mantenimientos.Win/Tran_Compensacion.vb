@@ -148,7 +148,7 @@ Partial Public Class Tran_Compensacion
     End Sub
 
     Private Sub btnExportar_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnExportar.ItemClick
-        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Compensaciones.xlsx"
+        Dim _fileName As String = My.Computer.FileSystem.GetTempFileName & "_Compensaciones.xlsx"
         GridControl1.ExportToXlsx(_fileName)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(_fileName)

@@ -193,7 +193,7 @@ Partial Public Class Tran_Compensacion_Edit
         ' GetTempFileName creates an empty file, and the suffix makes a second path beside it. The
         ' export goes to that new path, which Process.Start opens with the program registered for
         ' .xls.
-        Dim Temporal As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Compensacion.xls"
+        Dim Temporal As String = My.Computer.FileSystem.GetTempFileName & "_Compensacion.xls"
         GridView2.ExportToXls(Temporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
         Process.Start(Temporal)

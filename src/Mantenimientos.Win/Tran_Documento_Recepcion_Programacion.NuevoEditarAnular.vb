@@ -161,13 +161,13 @@ Partial Public Class Tran_Documento_Recepcion_Programacion
         If Me.XtraTabControl1.SelectedTabPage Is XtraTabPage1 Then
             ' GetTempFileName yields a unique name, so adding the suffix gives each export its own
             ' path. A file still open in Excel is not overwritten.
-            Dim pathArchivo As String = My.Computer.FileSystem.GetTempFileName().ToString + "_Programacion_Documentos_Pendientes.xls"
+            Dim pathArchivo As String = My.Computer.FileSystem.GetTempFileName() + "_Programacion_Documentos_Pendientes.xls"
             Me.BandedGridView1.ExportToXls(pathArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
             ' The .xls extension lets the shell open the file with the associated program.
             Process.Start(pathArchivo)
         ElseIf Me.XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
-            Dim pathArchivo As String = My.Computer.FileSystem.GetTempFileName().ToString + "_Programacion_Documentos_Historicos.xls"
+            Dim pathArchivo As String = My.Computer.FileSystem.GetTempFileName() + "_Programacion_Documentos_Historicos.xls"
             Me.BandedGridView2.ExportToXls(pathArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)
             Process.Start(pathArchivo)

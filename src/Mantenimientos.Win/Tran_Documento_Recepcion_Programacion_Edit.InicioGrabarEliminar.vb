@@ -440,7 +440,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion_Edit
 
         ' GetTempFileName creates an empty .tmp file. The appended suffix makes a different file
         ' name, and that file is the one written and opened.
-        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName().ToString + "_Programacion_Pago" + ".xls"
+        Dim NombreArchivo As String = My.Computer.FileSystem.GetTempFileName() + "_Programacion_Pago" + ".xls"
         BandedGridView1.ExportToXls(NombreArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' The file is opened by whatever program Windows associates with .xls.

@@ -157,12 +157,12 @@ Partial Public Class Tran_Documento_Recepcion_Programacion_Recepcion
         If XtraTabControl1.SelectedTabPage Is Me.XtraTabPage1 Then
             ' The temp-file name is unique per call; the appended suffix gives a path ending in
             ' .xls, so Process.Start opens it with the associated spreadsheet program.
-            Dim sArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Recepcion_Documentos_Pendientes_Programados.xls"
+            Dim sArchivo As String = My.Computer.FileSystem.GetTempFileName + "_Recepcion_Documentos_Pendientes_Programados.xls"
             BandedGridView1.ExportToXls(sArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Diagnostics.Process.Start(sArchivo)
         ElseIf XtraTabControl1.SelectedTabPage Is Me.XtraTabPage2 Then
-            Dim sArchivo As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Recepcion_Documentos_Historicos_Programados.xls"
+            Dim sArchivo As String = My.Computer.FileSystem.GetTempFileName + "_Recepcion_Documentos_Historicos_Programados.xls"
             BandedGridView2.ExportToXls(sArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Diagnostics.Process.Start(sArchivo)

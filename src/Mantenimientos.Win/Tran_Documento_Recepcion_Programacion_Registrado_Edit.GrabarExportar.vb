@@ -51,7 +51,7 @@ Partial Public Class Tran_Documento_Recepcion_Programacion_Registrado_Edit
 
         ' GetTempFileName creates an empty file; the appended suffix gives a different path, so
         ' each export writes a new file beside it.
-        Dim ruta As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Documentos_Pendientes.xls"
+        Dim ruta As String = My.Computer.FileSystem.GetTempFileName & "_Documentos_Pendientes.xls"
 
         Me.BandedGridView1.ExportToXls(ruta)
 

@@ -43,7 +43,7 @@ Partial Public Class Tran_Documento_Venta
     Sub Exportar()
         ' GetTempFileName creates an empty .tmp file. Appending the suffix gives a separate path
         ' such as "tmpXXXX.tmp_Documentos.xlsx", and the .tmp file is left behind.
-        Dim direc As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Documentos.xlsx"
+        Dim direc As String = My.Computer.FileSystem.GetTempFileName & "_Documentos.xlsx"
         BandedGridView1.ExportToXlsx(direc)
 
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.Resources.ok)

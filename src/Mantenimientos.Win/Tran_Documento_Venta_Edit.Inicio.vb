@@ -63,7 +63,7 @@ Partial Public Class Tran_Documento_Venta_Edit
     Public Sub Exportar()
         ' The export goes to a new name built from the temp file name plus "_Doc_Venta.xls",
         ' for example "tmpA1.tmp_Doc_Venta.xls".
-        Dim FileName As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Doc_Venta.xls"
+        Dim FileName As String = My.Computer.FileSystem.GetTempFileName + "_Doc_Venta.xls"
 
         gvDetalle.ExportToXls(FileName)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -216,7 +216,7 @@ Partial Public Class Tran_Liquidacion_Edit
     Public Sub Exportar()
         ' GetTempFileName creates an empty .tmp file. The export writes to that name plus a
         ' suffix, for example tmp1A2B.tmp_Liquidacion.xls, so the .tmp file remains.
-        Dim fileExists As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Liquidacion.xls"
+        Dim fileExists As String = My.Computer.FileSystem.GetTempFileName + "_Liquidacion.xls"
         GridView2.ExportToXls(fileExists)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' The file opens with whatever program Windows associates with .xls.

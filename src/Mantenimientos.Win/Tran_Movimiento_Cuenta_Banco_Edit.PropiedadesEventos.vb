@@ -234,7 +234,7 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_Edit
     Public Sub Exportar()
         ' GetTempFileName creates an empty temporary file, and the suffix gives a new name beside
         ' it, e.g. "tmp1A2B.tmp_Egreso.xls".
-        Dim Donde As String = My.Computer.FileSystem.GetTempFileName.ToString & IIf(_Ingreso_Egreso = "E", "_Egreso.xls", "_Ingreso.xls")
+        Dim Donde As String = My.Computer.FileSystem.GetTempFileName & IIf(_Ingreso_Egreso = "E", "_Egreso.xls", "_Ingreso.xls")
         GridView2.ExportToXls(Donde)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows has set for .xls.

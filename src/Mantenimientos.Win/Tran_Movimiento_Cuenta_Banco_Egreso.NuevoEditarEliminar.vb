@@ -58,7 +58,7 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_Egreso
         Dim sArchivo As String
         ' A unique temp name with the suffix appended avoids overwriting an earlier export.
         ' Process.Start then opens it with whatever program is associated with .xls.
-        sArchivo = My.Computer.FileSystem.GetTempFileName.ToString & "_Egresos.xls"
+        sArchivo = My.Computer.FileSystem.GetTempFileName & "_Egresos.xls"
         GridView1.ExportToXls(sArchivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(sArchivo)

@@ -93,7 +93,7 @@ Partial Public Class Tran_Movimiento_Cuenta_Banco_Ingreso
     Public Sub Exportar()
         ' GetTempFileName creates an empty temporary file. Appending the suffix gives a different
         ' name, so the export goes to a new file beside it.
-        Dim direccio As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Ingresos.xls"
+        Dim direccio As String = My.Computer.FileSystem.GetTempFileName & "_Ingresos.xls"
         GridView1.ExportToXls(direccio)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

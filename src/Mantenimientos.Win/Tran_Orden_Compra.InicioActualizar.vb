@@ -289,7 +289,7 @@ Partial Public Class Tran_Orden_Compra
         ' GetTempFileName creates an empty temporary file. The export goes to that name with
         ' "_Ordenes_Compra.xls" appended, which Process.Start then opens with its associated
         ' program.
-        fileName = My.Computer.FileSystem.GetTempFileName.ToString() & "_Ordenes_Compra.xls"
+        fileName = My.Computer.FileSystem.GetTempFileName & "_Ordenes_Compra.xls"
         BandedGridView1.ExportToXls(fileName)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(fileName)

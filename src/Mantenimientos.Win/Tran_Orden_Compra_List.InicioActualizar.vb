@@ -249,7 +249,7 @@ Partial Public Class Tran_Orden_Compra_List
         Dim Temporal As String
         ' GetTempFileName creates an empty .tmp file, and the suffix makes a second, new name, for
         ' example "tmp1A2B.tmp_Ordenes_Compra.xls".
-        Temporal = My.Computer.FileSystem.GetTempFileName().ToString & "_Ordenes_Compra.xls"
+        Temporal = My.Computer.FileSystem.GetTempFileName() & "_Ordenes_Compra.xls"
         BandedGridView1.ExportToXls(Temporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' The file opens in whatever application Windows associates with .xls.

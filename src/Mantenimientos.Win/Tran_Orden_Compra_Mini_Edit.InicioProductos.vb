@@ -51,7 +51,7 @@ Partial Public Class Tran_Orden_Compra_Mini_Edit
     Public Sub Exportar()
         ' GetTempFileName creates an empty file. The appended suffix gives a new path ending in
         ' .xls, which Process.Start opens with the associated program.
-        Dim namefile As String = My.Computer.FileSystem.GetTempFileName.ToString
+        Dim namefile As String = My.Computer.FileSystem.GetTempFileName
         namefile = namefile + "_Orden_Compra.xls"
         GridView2.ExportToXls(namefile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

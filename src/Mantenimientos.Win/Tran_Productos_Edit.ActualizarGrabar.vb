@@ -360,7 +360,7 @@ Partial Public Class Tran_Productos_Edit
     Sub Exportar()
         ' The suffix is added after the temporary name, giving a path that ends in
         ' ".tmp_Productos.xls".
-        Dim path As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_Productos.xls"
+        Dim path As String = My.Computer.FileSystem.GetTempFileName() + "_Productos.xls"
         Me.gvProductos.ExportToXls(path)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

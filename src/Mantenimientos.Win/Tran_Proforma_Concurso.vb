@@ -254,7 +254,7 @@ Public Class Tran_Proforma_Concurso
     Sub Exportar()
         ' GetTempFileName creates an empty .tmp file. The workbook goes to a different name with
         ' the suffix appended, and the .tmp file is left behind.
-        Dim archivo_excel As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Proforma_Concurso" & ".xls"
+        Dim archivo_excel As String = My.Computer.FileSystem.GetTempFileName() & "_Proforma_Concurso" & ".xls"
         PivotGridControl1.ExportToXls(archivo_excel)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(archivo_excel)

@@ -230,7 +230,7 @@ Partial Public Class Tran_Proforma_Edit
         If XtraTabControl1.SelectedTabPage Is XtraTabPage1 Then
             ' GetTempFileName creates an empty temp file. Appending the suffix gives a new unique
             ' .xls path next to it, and that .tmp file is left in place.
-            Dim EX As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Proforma_Productos.xls"
+            Dim EX As String = My.Computer.FileSystem.GetTempFileName & "_Proforma_Productos.xls"
             GridView2.ExportToXls(EX)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             ' Opens the file with whatever program is associated with .xls. The user must use Save
@@ -239,7 +239,7 @@ Partial Public Class Tran_Proforma_Edit
         Else
             ' Only the products and suppliers tabs export; on any other tab nothing happens.
             If XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
-                Dim EX As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Proforma_Proveedores.xls"
+                Dim EX As String = My.Computer.FileSystem.GetTempFileName & "_Proforma_Proveedores.xls"
                 gvProveedores.ExportToXls(EX)
                 AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
                 System.Diagnostics.Process.Start(EX)

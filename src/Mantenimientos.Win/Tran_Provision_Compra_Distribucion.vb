@@ -575,7 +575,7 @@ Public Class Tran_Provision_Compra_Distribucion
 
         ' The temp file name plus a suffix gives a new path for each export, and the file opens in
         ' the program associated with .xls.
-        ubicacionTemporal = My.Computer.FileSystem.GetTempFileName().ToString() & "Distribucion.xls"
+        ubicacionTemporal = My.Computer.FileSystem.GetTempFileName() & "Distribucion.xls"
         GridView2.ExportToXls(ubicacionTemporal)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(ubicacionTemporal)

@@ -141,7 +141,7 @@ Partial Public Class Tran_Provision_Registrado
         Dim RutaArchivo As String
         ' The suffix follows the temp file name, giving for example
         ' tmp1A2.tmp_Documentos_X_Pagar.xls.
-        RutaArchivo = My.Computer.FileSystem.GetTempFileName.ToString & "_Documentos_X_Pagar.xls"
+        RutaArchivo = My.Computer.FileSystem.GetTempFileName & "_Documentos_X_Pagar.xls"
         BandedGridView1.ExportToXls(RutaArchivo)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -81,14 +81,14 @@ Partial Public Class Tran_Registrado
 
             ' A fresh temp name per export keeps earlier exports from being overwritten; the shell
             ' then opens the file with its associated program.
-            Dim tmp_name As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Documentos_X_Pagar.xls"
+            Dim tmp_name As String = My.Computer.FileSystem.GetTempFileName & "_Documentos_X_Pagar.xls"
             BandedGridView1.ExportToXls(tmp_name)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(tmp_name)
 
         ElseIf Me.XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
 
-            Dim tmp_name2 As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Documentos_X_Cobrar.xls"
+            Dim tmp_name2 As String = My.Computer.FileSystem.GetTempFileName & "_Documentos_X_Cobrar.xls"
             BandedGridView2.ExportToXls(tmp_name2)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(tmp_name2)

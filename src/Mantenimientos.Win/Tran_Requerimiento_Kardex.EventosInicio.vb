@@ -116,13 +116,13 @@ Partial Public Class Tran_Requerimiento_Kardex
             ' GetTempFileName creates an empty .tmp file, and the suffix makes a different path,
             ' so that .tmp file is left behind. For example, "tmp5A2.tmp" becomes
             ' "tmp5A2.tmp_Requerimientos_Pendientes.xls".
-            Dim TempName As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_Requerimientos_Pendientes.xls"
+            Dim TempName As String = My.Computer.FileSystem.GetTempFileName() + "_Requerimientos_Pendientes.xls"
             GridView1.ExportToXls(TempName)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             ' Opens the file with whatever program Windows associates with .xls.
             System.Diagnostics.Process.Start(TempName)
         ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
-            Dim TempName As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_Requerimientos_Historicos.xls"
+            Dim TempName As String = My.Computer.FileSystem.GetTempFileName() + "_Requerimientos_Historicos.xls"
             GridView2.ExportToXls(TempName)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(TempName)

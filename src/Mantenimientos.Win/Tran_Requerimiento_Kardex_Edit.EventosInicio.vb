@@ -380,7 +380,7 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit
 
         ' The export goes to the temporary file name with "_Requerimiento.xls" appended, so it is
         ' a different file from the one GetTempFileName creates.
-        Dim archivoExportado As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Requerimiento.xls"
+        Dim archivoExportado As String = My.Computer.FileSystem.GetTempFileName & "_Requerimiento.xls"
         GridView2.ExportToXls(archivoExportado)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' The file opens in whatever application the system associates with .xls.

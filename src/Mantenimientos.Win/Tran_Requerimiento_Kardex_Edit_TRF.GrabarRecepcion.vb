@@ -43,7 +43,7 @@ Partial Public Class Tran_Requerimiento_Kardex_Edit_TRF
     Public Sub Exportar()
         ' The .xls suffix lets Process.Start open the file with the program registered for that
         ' extension.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString() & "_Requerimiento.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName() & "_Requerimiento.xls"
         GridView2.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(archivo)

@@ -113,7 +113,7 @@ Public Class Tran_Requerimiento_Kardex_Recepcion
             ' GetTempFileName gives a new .tmp path on every call, so the suffix makes a unique
             ' name such as "...tmp_Recepcion_Requerimientos_Pendientes.xls". Earlier exports are
             ' not overwritten. Process.Start opens the file in its associated program.
-            Dim File_Name_XLS As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Recepcion_Requerimientos_Pendientes.xls"
+            Dim File_Name_XLS As String = My.Computer.FileSystem.GetTempFileName + "_Recepcion_Requerimientos_Pendientes.xls"
             GridView1.ExportToXls(File_Name_XLS)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(File_Name_XLS)
@@ -121,7 +121,7 @@ Public Class Tran_Requerimiento_Kardex_Recepcion
 
         ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
 
-            Dim File_Name_XLS As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Recepcion_Requerimientos_Historicos.xls"
+            Dim File_Name_XLS As String = My.Computer.FileSystem.GetTempFileName + "_Recepcion_Requerimientos_Historicos.xls"
             GridView2.ExportToXls(File_Name_XLS)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(File_Name_XLS)

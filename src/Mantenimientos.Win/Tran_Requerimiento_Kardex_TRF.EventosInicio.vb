@@ -116,7 +116,7 @@ Partial Public Class Tran_Requerimiento_Kardex_TRF
             ' GetTempFileName creates a new empty temp file on each call. Adding the suffix gives
             ' a distinct path, so earlier exports are never overwritten. The empty temp file
             ' itself stays on disk.
-            Dim Hoja_Trabajo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Requerimientos_Pendientes.xls"
+            Dim Hoja_Trabajo As String = My.Computer.FileSystem.GetTempFileName & "_Requerimientos_Pendientes.xls"
             GridView1.ExportToXls(Hoja_Trabajo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", _
                                "OK", _
@@ -124,7 +124,7 @@ Partial Public Class Tran_Requerimiento_Kardex_TRF
             ' This opens the file in whatever program is associated with .xls.
             System.Diagnostics.Process.Start(Hoja_Trabajo)
         ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
-            Dim Hoja_Trabajo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Requerimientos_Historicos.xls"
+            Dim Hoja_Trabajo As String = My.Computer.FileSystem.GetTempFileName & "_Requerimientos_Historicos.xls"
             GridView2.ExportToXls(Hoja_Trabajo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", _
                                "OK", _

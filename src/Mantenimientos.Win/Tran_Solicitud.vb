@@ -44,13 +44,13 @@ Public Class Tran_Solicitud
             Dim FileExportPathx As String
             ' GetTempFileName creates an empty temp file. Adding the suffix names a second file
             ' next to it, which Process.Start opens with the program associated with .xls.
-            FileExportPathx = My.Computer.FileSystem.GetTempFileName.ToString & "_Solicitudes_Pendientes.xls"
+            FileExportPathx = My.Computer.FileSystem.GetTempFileName & "_Solicitudes_Pendientes.xls"
             GridView1.ExportToXls(FileExportPathx)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(FileExportPathx)
         ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
             Dim FileExportPathx As String
-            FileExportPathx = My.Computer.FileSystem.GetTempFileName.ToString & "_Solicitudes_Historicas.xls"
+            FileExportPathx = My.Computer.FileSystem.GetTempFileName & "_Solicitudes_Historicas.xls"
             GridView2.ExportToXls(FileExportPathx)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             System.Diagnostics.Process.Start(FileExportPathx)

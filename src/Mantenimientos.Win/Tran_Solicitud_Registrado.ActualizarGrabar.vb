@@ -75,7 +75,7 @@ Partial Public Class Tran_Solicitud_Registrado
     End Sub
     Public Sub Exportar()
         ' The suffix makes a new path beside the empty temp file that GetTempFileName creates.
-        Dim _File As String = My.Computer.FileSystem.GetTempFileName().ToString() + "_Solicitudes_Productos.xls"
+        Dim _File As String = My.Computer.FileSystem.GetTempFileName() + "_Solicitudes_Productos.xls"
         GridView1.ExportToXls(_File)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(_File)

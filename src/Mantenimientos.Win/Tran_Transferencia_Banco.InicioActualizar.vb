@@ -54,7 +54,7 @@ Partial Public Class Tran_Transferencia_Banco
     Public Sub Exportar()
         Dim Archivo As String
         ' The suffix is added to a fresh temp name, so each export writes its own file.
-        Archivo = My.Computer.FileSystem.GetTempFileName().ToString + "_Transferencias.xls"
+        Archivo = My.Computer.FileSystem.GetTempFileName() + "_Transferencias.xls"
         GridView1.ExportToXls(Archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(Archivo)

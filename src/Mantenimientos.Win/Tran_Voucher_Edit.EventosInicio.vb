@@ -153,7 +153,7 @@ Partial Public Class Tran_Voucher_Edit
     Public Sub Exportar()
         ' The file name is built from a temporary file name plus a suffix. Process.Start then
         ' opens it with whatever program is registered for .xls.
-        Dim exportFile As String = My.Computer.FileSystem.GetTempFileName.ToString + "_Asiento.xls"
+        Dim exportFile As String = My.Computer.FileSystem.GetTempFileName + "_Asiento.xls"
         GridView2.ExportToXls(exportFile)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(exportFile)

@@ -318,7 +318,7 @@ Public Class TransferenciaCD
         Dim archivo As String
         ' GetTempFileName creates an empty .tmp file. The suffix gives a separate path, for
         ' example "tmp1A2B.tmp_Guia_Remision.xls", and the .tmp file stays behind.
-        archivo = My.Computer.FileSystem.GetTempFileName.ToString & "_Guia_Remision.xls"
+        archivo = My.Computer.FileSystem.GetTempFileName & "_Guia_Remision.xls"
         GridView1.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is associated with .xls.

@@ -131,7 +131,7 @@ Public Class TransferenciasConsignacion
         ' GetTempFileName creates a unique empty file. Adding the suffix gives a distinct path
         ' that the export writes to, and Process.Start opens it with the program registered for
         ' .xls.
-        Dim nombre = My.Computer.FileSystem.GetTempFileName.ToString + "_datos.xls"
+        Dim nombre = My.Computer.FileSystem.GetTempFileName + "_datos.xls"
         gvPrincipal.ExportToXls(nombre)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(nombre)

@@ -144,7 +144,7 @@ Public Class TransferenciasConsignacionComercial
         Dim archivo As String
         ' GetTempFileName creates an empty .tmp file. The workbook goes to that name plus
         ' "_datos.xlsx", next to the empty file.
-        archivo = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xlsx"
+        archivo = My.Computer.FileSystem.GetTempFileName & "_datos.xlsx"
 
         gvPrincipal.ExportToXlsx(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

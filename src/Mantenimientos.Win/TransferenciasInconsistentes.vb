@@ -63,7 +63,7 @@ Public Class TransferenciasInconsistentes
 
         ' The appended suffix gives the file an .xls extension, so Process.Start opens it with the
         ' program registered for that type.
-        file_name = My.Computer.FileSystem.GetTempFileName().ToString() & "_datos.xls"
+        file_name = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         gvPrincipal.ExportToXls(file_name)
 
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -291,7 +291,7 @@ Public Class TransferenciasTiendas
     Public Sub exportar()
         ' GetTempFileName creates an empty temp file, and the ".xls" suffix gives a separate new
         ' path for the export.
-        Dim directory As String = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        Dim directory As String = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
         gvPrincipal.ExportToXls(directory)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(directory)

@@ -80,7 +80,7 @@ Public Class ValesConsumo
         ' The name is built from a fresh temporary file name plus a suffix, so each export gets
         ' its own path and no earlier export is overwritten. Process.Start then opens it with
         ' whatever program handles .xls files.
-        Dim file As String = My.Computer.FileSystem.GetTempFileName().ToString + "_datos.xls"
+        Dim file As String = My.Computer.FileSystem.GetTempFileName() + "_datos.xls"
         gvPrincipal.ExportToXls(file)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(file)

@@ -72,7 +72,7 @@ Public Class ValesConsumoAutomaticos
     Sub exportar()
         ' GetTempFileName creates a unique empty temp file, so appending the suffix gives a unique
         ' path. That temp file itself remains on disk.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString + "_datos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName() + "_datos.xls"
         gvPrincipal.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(archivo)

@@ -92,7 +92,7 @@ Public Class ValesConsumoMotivo
         Dim archivo As String
         ' GetTempFileName creates the temp file, and the suffix makes a different name beside it,
         ' e.g. tmp3F.tmp_datos.xls, so the export writes to a new file.
-        archivo = My.Computer.FileSystem.GetTempFileName.ToString & "_datos.xls"
+        archivo = My.Computer.FileSystem.GetTempFileName & "_datos.xls"
 
         gvPrincipal.ExportToXls(archivo)
 

@@ -18,7 +18,7 @@ Public Class VariacionCostoUnitario
     End Sub
 
     Public Sub exportar()
-        Dim fileXLS As String = My.Computer.FileSystem.GetTempFileName().ToString & "_datos.xls"
+        Dim fileXLS As String = My.Computer.FileSystem.GetTempFileName() & "_datos.xls"
         gvPrincipal.ExportToXls(fileXLS)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(fileXLS)

@@ -172,7 +172,7 @@ Public Class VentaTortevexDet
         Else
             ' The .xls suffix makes Process.Start open the file with the program registered for
             ' that extension.
-            strReporte = My.Computer.FileSystem.GetTempFileName.ToString + "_ListaVentas.xls"
+            strReporte = My.Computer.FileSystem.GetTempFileName + "_ListaVentas.xls"
 
             gvDetalle.ExportToXls(strReporte)
 

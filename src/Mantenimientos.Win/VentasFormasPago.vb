@@ -24,7 +24,7 @@ Public Class VentasFormasPago
     Sub exportar()
         ' GetTempFileName creates an empty .tmp file. The suffix makes a separate path beside it,
         ' e.g. "tmp1.tmp_MillasBenefit.xlsX".
-        Dim path_excel As String = My.Computer.FileSystem.GetTempFileName.ToString & "_MillasBenefit.xlsX"
+        Dim path_excel As String = My.Computer.FileSystem.GetTempFileName & "_MillasBenefit.xlsX"
         gvPrincipal.ExportToXlsx(path_excel)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         System.Diagnostics.Process.Start(path_excel)

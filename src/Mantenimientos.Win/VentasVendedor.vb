@@ -164,7 +164,7 @@ Public Class VentasVendedor
         Else
             ' A separate file is created next to the temp file and opened with the default
             ' program.
-            rutaArchivo = My.Computer.FileSystem.GetTempFileName.ToString & "_Ventas_x_Vendedor.xlsx"
+            rutaArchivo = My.Computer.FileSystem.GetTempFileName & "_Ventas_x_Vendedor.xlsx"
             PivotGridControl1.ExportToXlsx(rutaArchivo, options)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
             Process.Start(rutaArchivo)

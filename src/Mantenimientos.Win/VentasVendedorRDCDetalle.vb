@@ -172,7 +172,7 @@ Public Class VentasVendedorRDCDetalle
             End If
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel " & strNombreArchivo & " ha sido creado.", "OK", My.Resources.ok)
         Else
-            strNombreArchivo = My.Computer.FileSystem.GetTempFileName.ToString & "_Ventas_x_Vendedor.xlsx"
+            strNombreArchivo = My.Computer.FileSystem.GetTempFileName & "_Ventas_x_Vendedor.xlsx"
             If tabConsulta.SelectedTabPage.Name = "D" Then
                 GridVentas2.ExportToXlsx(strNombreArchivo, options)
             End If

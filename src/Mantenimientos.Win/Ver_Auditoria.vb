@@ -62,7 +62,7 @@ Public Class Ver_Auditoria
         Dim RutaADJ_1 As String
         ' The suffix follows the whole temp name, e.g. tmp5A.tmp_Auditoria.xls; the .xls ending
         ' lets Process.Start open it with the associated program.
-        RutaADJ_1 = My.Computer.FileSystem.GetTempFileName.ToString + "_Auditoria.xls"
+        RutaADJ_1 = My.Computer.FileSystem.GetTempFileName + "_Auditoria.xls"
         'NOMBRE CON EL CUAL SE GUARDARA EL DOCUMENTO EN EXCEL
         GridView1.ExportToXls(RutaADJ_1)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)

@@ -75,7 +75,7 @@ Public Class analisisPuntos
     Sub exportar()
         ' The .xls ending lets Process.Start open the file with the program registered for that
         ' extension.
-        Dim rutaTemp = My.Computer.FileSystem.GetTempFileName.ToString + "_Analisis de Puntos.xls"
+        Dim rutaTemp = My.Computer.FileSystem.GetTempFileName + "_Analisis de Puntos.xls"
         Me.pgPuntos.ExportToXls(rutaTemp)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(rutaTemp)

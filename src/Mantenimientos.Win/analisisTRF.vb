@@ -83,7 +83,7 @@ Public Class analisisTRF
     Dim filePath As String
     ' GetTempFileName creates an empty .tmp file. The export goes to a second name built from it,
     ' such as "tmpA1B2.tmp_datos.xlsx", and the .tmp file is left behind.
-    filePath = My.Computer.FileSystem.GetTempFileName.ToString() + "_datos.xlsx"
+    filePath = My.Computer.FileSystem.GetTempFileName + "_datos.xlsx"
     gvPrincipal.ExportToXlsx(filePath)
 
 

@@ -104,7 +104,7 @@ Public Class aprobaciones
     Sub Exportar()
         ' The suffix gives a path such as "tmp1A2B.tmp_Ordenes_Compra.xls", so the export never
         ' overwrites the empty file GetTempFileName creates.
-        Dim nombre_archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Ordenes_Compra.xls"
+        Dim nombre_archivo As String = My.Computer.FileSystem.GetTempFileName & "_Ordenes_Compra.xls"
         Me.GridView1.ExportToXls(nombre_archivo)
         Me.AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program is registered for .xls.

@@ -160,7 +160,7 @@ Partial Public Class bandejaAprobacionAC
         ' GetTempFileName creates an empty .tmp file and returns its path. Appending the suffix
         ' gives a distinct name, such as "...\tmp1A2B.tmp_ACUERDOS.xls". The .tmp file itself is
         ' left in the temp folder.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName.ToString & "_ACUERDOS.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName & "_ACUERDOS.xls"
         BandedGridView1.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         ' Opens the file with whatever program Windows associates with .xls. The file stays in the

@@ -247,7 +247,7 @@ Public Class bandejaAprobacionMultipleOC
     Sub Exportar()
         ' The suffix gives the file an .xls extension, so Process.Start opens it with the program
         ' registered for that type.
-        Dim direc As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xls"
+        Dim direc As String = My.Computer.FileSystem.GetTempFileName & "_Productos.xls"
         gvCabecera.ExportToXls(direc)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(direc)

@@ -268,7 +268,7 @@ Public Class bandejaAprobacionMultipleOCCorporativa
     Sub Exportar()
         ' GetTempFileName creates an empty file. The suffix gives a separate path, which
         ' Process.Start opens with the program associated with .xls.
-        Dim file As String = My.Computer.FileSystem.GetTempFileName.ToString & "_Productos.xls"
+        Dim file As String = My.Computer.FileSystem.GetTempFileName & "_Productos.xls"
         gvCabecera.ExportToXls(file)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(file)

@@ -244,7 +244,7 @@ Public Class bandejaAprobacionOC
         ' GetTempFileName creates an empty .tmp file, and the suffix makes a new path next to it,
         ' for example "tmp1A.tmp_Orden_Compra.xls". Process.Start then opens that path with the
         ' program registered for .xls.
-        Dim ls_file As String = My.Computer.FileSystem.GetTempFileName().ToString & "_Orden_Compra.xls"
+        Dim ls_file As String = My.Computer.FileSystem.GetTempFileName() & "_Orden_Compra.xls"
         gvCabecera.ExportToXls(ls_file)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(ls_file)

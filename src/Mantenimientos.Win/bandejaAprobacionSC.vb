@@ -197,7 +197,7 @@ Public Class bandejaAprobacionSC
         ' GetTempFileName creates an empty .tmp file. The suffix produces a second name next to
         ' it, for example "tmp1A2B.tmp_Productos.xls", and that is the file that gets exported and
         ' opened.
-        Dim archivo As String = My.Computer.FileSystem.GetTempFileName().ToString + "_Productos.xls"
+        Dim archivo As String = My.Computer.FileSystem.GetTempFileName() + "_Productos.xls"
         gvCabecera.ExportToXls(archivo)
         AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
         Process.Start(archivo)
