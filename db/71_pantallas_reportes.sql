@@ -1,4 +1,4 @@
--- Report and transaction screens of issue 10 (AnalisisVentas, Movimientos, Tran_Documento_Recepcion_Compra_Edit ...).
+-- Report and transaction screens (AnalisisVentas, Movimientos, Tran_Documento_Recepcion_Compra_Edit ...).
 -- The finder of the purchase receipt's document (General.eBusqueda_Nuevo.Tran_Documento_Recepcion_Compra): the active
 -- document types a purchase can be received with (flag_compra), other than the fees receipts that have their own screen.
 INSERT INTO mb_demo.busqueda_nuevo (idbusqueda, valuemember, displaymember, nombreformulario, consulta) VALUES

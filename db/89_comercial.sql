@@ -1,4 +1,4 @@
--- Commercial rows the screens need (issue 51): the e-commerce channels web orders come from (RsCampaniaEdit lists them),
+-- Commercial rows the screens need: the e-commerce channels web orders come from (RsCampaniaEdit lists them),
 -- the order's "TRF de" interface (PedidosEdit stores it), and the web branch (idtipo_sucursal 9) with its warehouse "on web",
 -- from which FacturarPedidos / FacturarPedidosLinio invoice the web orders.
 CREATE TABLE IF NOT EXISTS mb_demo.ecommerce (idecommerce int PRIMARY KEY, ecommerce varchar(100), codigo_estado varchar(2) DEFAULT '01');

@@ -25,7 +25,7 @@ Public Class SolicitudTests
         Assert.Contains("ADMIN", aprobadores.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codigo_usuario"))))
         Assert.Empty(Aprobaciones_BL.traerAprobadores(50000, "01").Rows)
 
-        ' Saved, it is in the tray of the approver of the rule for requests (issue 62 item 2).
+        ' Saved, it is in the tray of the approver of the rule for requests.
         Dim pendiente = Compra_Solicitud_BL.aprobacionesPedientesPorUsuario("ADMIN").Select("idsolicitud=" & id)
         Assert.Single(pendiente)
         Assert.True(Compra_Solicitud_BL.aprobarSC(id, pendiente(0)("idauditoria")))

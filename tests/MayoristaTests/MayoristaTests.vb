@@ -109,7 +109,7 @@ Public Class MayoristaTests
 
     ''' <summary>An approved order is served by its guides (GuiasPedidos saves them through Kardex_BL.Nuevo) whether they are invoiced yet or not: a
     ''' guide invoice (Facturar Guías) carries the guide's order and marks the guide invoiced, and 66 (GeneraDocMasivos, states 25 and 37)
-    ''' offers only what no guide served (issue 68 item 3).</summary>
+    ''' offers only what no guide served.</summary>
     <Fact>
     Public Sub Pedido_servido_por_sus_guias_queda_atendido_facturadas_o_no()
         Dim P As New Pedidos_BL, ped = Pedido()

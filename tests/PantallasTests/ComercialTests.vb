@@ -4,7 +4,7 @@ Imports Mantenimientos.Win
 Imports TelviZo.BusinessEntities
 Imports TelviZo.BusinessLogic
 
-''' <summary>Commercial and administration screens of issue 30 through their main action: sellers, customers' zone and
+''' <summary>Commercial and administration screens through their main action: sellers, customers' zone and
 ''' delivery places, orders by type, the wholesale analysis by zone, dispatch guides' series, the interfaces and users lists.</summary>
 Public Class ComercialTests
 
@@ -445,7 +445,7 @@ Public Class ComercialTests
         End Using
     End Sub
 
-    ''' <summary>Usuarios' Activo check (ValueChecked 1) is ticked for an active user: the list gave no codigo_estado (issue 73 item 6).</summary>
+    ''' <summary>Usuarios' Activo check (ValueChecked 1) is ticked for an active user: the list gave no codigo_estado.</summary>
     <Fact>
     Public Sub UsuariosMarcaActivoAlUsuarioActivo()
         General.TB_Estados = Estado_BL.Listar_Todos()
@@ -476,7 +476,7 @@ Public Class ComercialTests
         End Try
     End Sub
 
-    ''' <summary>Usuarios' Editar opens the group of the focused row (VENTAS, 2): the list gave no idgrupo, so it said no row was chosen (issue 77 item 2).</summary>
+    ''' <summary>Usuarios' Editar opens the group of the focused row (VENTAS, 2): the list gave no idgrupo, so it said no row was chosen.</summary>
     <Fact>
     Public Sub UsuariosEditarAbreElGrupoDeLaFila()
         General.TB_Estados = Estado_BL.Listar_Todos()

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
 
-''' <summary>The screens of issue 12 that their callers open and nobody declared (Ajuste, PercepcionesAdd,
+''' <summary>The screens that their callers open and nobody declared (Ajuste, PercepcionesAdd,
 ''' PuntosChicGaldabex_edit, Man_Familia_SUNAT, ReporteMayorista), opened as their callers open them, on data the test makes.</summary>
 Public Class PantallasATests
 

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
 
-''' <summary>The screens of issue 12 that their callers open and nobody declared (ProductosVarios, LiquidacionesEdit,
+''' <summary>The screens that their callers open and nobody declared (ProductosVarios, LiquidacionesEdit,
 ''' Tran_Documento_Cancelacion), opened as their callers open them, on data the test makes.</summary>
 Public Class PantallasBTests
 

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Mantenimientos.Win
 Imports TelviZo.BusinessLogic
 
-''' <summary>The transfer screens of issue 12 that their lists open and nobody declared (TransferenciaTiendaEdit and the names
+''' <summary>The transfer screens that their lists open and nobody declared (TransferenciaTiendaEdit and the names
 ''' that share it, TransferenciasConsignacionEdit, LiquidacionConsignacionEdit, RecepcionDespachosPicking), opened with the members
 ''' their callers set, on data the test makes.</summary>
 Public Class PantallasCTests

@@ -110,7 +110,7 @@ Public Class PantallasComercialPedidosTests
         Try
             ' The receipt's default motive (VENTA, it had none) sells from stock: the goods leave the web warehouse on a guide.
             Using pantalla As New FacturarPedidos
-                ' Shown as saved (issue 76 item 3): 202.00 less its IGV, where 207.90 was shown and saved with the discount recorded.
+                ' Shown as saved: 202.00 less its IGV, where 207.90 was shown and saved with the discount recorded.
                 Assert.Equal("171.19", Facturar(pantalla, BE.IDPEDIDO, Nothing).ExtendedProperties("neto"))
             End Using
             Dim idt = Ejecutar("SELECT idtransaccion FROM detalle_documento WHERE idpedido = @p", "@p", BE.IDPEDIDO)

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Mantenimientos.Win
 Imports TelviZo.BusinessLogic
 
-''' <summary>The purchase order and goods entry screens of issues 32 and 33, opened as their lists open them.</summary>
+''' <summary>The purchase order and goods entry screens, opened as their lists open them.</summary>
 Public Class PantallasComprasInventarioTests
 
     Public Sub New()
@@ -94,7 +94,7 @@ Public Class PantallasComprasInventarioTests
     End Sub
 
     ''' <summary>An order of two lines sent to its approval route (VENTAS required), Imprimir: the print shows the route's approver through the
-    ''' report's own layout (a local order's Orden_Compra 5009, made in Plantillas) and through the seeded foreign one (5063) (issue 207).</summary>
+    ''' report's own layout (a local order's Orden_Compra 5009, made in Plantillas) and through the seeded foreign one (5063).</summary>
     <Fact>
     Public Sub OrdenEnviadaAAprobacionImprimeSuAprobador()
         Dim orden As New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today, .Codigo_Moneda = "01", .Tipo_Cambio = 3.75D,
@@ -230,7 +230,7 @@ Public Class PantallasComprasInventarioTests
     End Sub
 
     ''' <summary>Solicitudes > Aprobar [F7] on a saved request: confirmed, the comment typed in its own dialog approves it
-    ''' with that comment (issue 62 item 1).</summary>
+    ''' with that comment.</summary>
     <Fact>
     Public Sub SolicitudSeApruebaConElComentarioEscrito()
         Dim id = Compra_Solicitud_BL.Nuevo(New Compra_Solicitud_BE With {.Fecha_Solicitud = Today, .Detalles = New List(Of Compra_Solicitud_BE.DetalleBE) From {
@@ -438,7 +438,7 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
-    ''' <summary>A saved parte opened in ParteEdit (Editar) and saved again after its Fecha box is left untouched keeps its time (issue 95);
+    ''' <summary>A saved parte opened in ParteEdit (Editar) and saved again after its Fecha box is left untouched keeps its time;
     ''' a date typed in the box is saved.</summary>
     <Fact>
     Public Sub ParteGrabadoDeNuevoGuardaSuHoraOLaFechaTecleada()
@@ -463,7 +463,7 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
-    ''' <summary>Parte de Salida Directa > Generar Parte de Salida on an approved, received requirement of two lines (issues 89, 92): ParteEdit loads
+    ''' <summary>Parte de Salida Directa > Generar Parte de Salida on an approved, received requirement of two lines: ParteEdit loads
     ''' their pending quantities, and Grabar saves the lines with the requirement's id and serves them (cantidad_atendida); saved again, it stays so.
     ''' A second parte of the open line with a typed line of the served product serves only the open line.</summary>
     <Fact>
@@ -608,7 +608,7 @@ Public Class PantallasComprasInventarioTests
     End Sub
 
     ''' <summary>Mov. Internos (199) and Partes de Salida (206), Nuevo in ALMACEN TIENDA, the warehouse chosen again, an AJUSTE POR INVENTARIO (SALIDA)
-    ''' of one line: Grabar saves the parte with the number the screen proposed, and the next Nuevo proposes another (issue 187).</summary>
+    ''' of one line: Grabar saves the parte with the number the screen proposed, and the next Nuevo proposes another.</summary>
     <Fact>
     Public Sub ParteGrabadoConElNumeroPropuestoNoSeRepiteEnElSiguiente()
         For Each abrir In {Function() CType(New ParteEditMovInternos With {.IdRegistro = 0, .Codigo_Documento = "008", .idalmacen = 2, .origenForm = 1}, Form),
@@ -732,7 +732,7 @@ Public Class PantallasComprasInventarioTests
 
     ''' <summary>Mov. Internos (199) and Partes de Salida (206, as it runs under Talratro, its credential 111), Nuevo in ALMACEN PRINCIPAL, an AJUSTE POR
     ''' INVENTARIO (SALIDA) whose lines are brought in by Importar from a sheet of codigo_producto and cantidad (two rows): Grabar, answered Sí, saves
-    ''' the parte with both lines, and the screen, opened and opened again on the saved parte, shows them with no Error (issue 192).</summary>
+    ''' the parte with both lines, and the screen, opened and opened again on the saved parte, shows them with no Error.</summary>
     <Fact>
     Public Sub ParteConLineasImportadasSeGraba()
         Dim hoja = IO.Path.Combine(IO.Path.GetTempPath(), "parte" & Now.Ticks & ".xlsx")
@@ -795,7 +795,7 @@ Public Class PantallasComprasInventarioTests
     End Sub
 
     ''' <summary>Mov. Internos (199) under piscos (credential 640), whose personaliza shows the lines' cajas, botellas, codigo_caja and codigo_botella:
-    ''' Nuevo, and a saved transfer's exit (one line), open with their lines and no Error (issue 205).</summary>
+    ''' Nuevo, and a saved transfer's exit (one line), open with their lines and no Error.</summary>
     <Fact>
     Public Sub MovInternosBajoPiscosCargaSusLineas()
         Dim credencial = General.CredencialSistema, antes = Errores(), parte = Transferencia(1)
@@ -840,7 +840,7 @@ Public Class PantallasComprasInventarioTests
     End Sub
 
     ''' <summary>Partes de Salida (206) and Mov. Internos (199) under a user whose usuario_id starts with VENTAS open with no Error, their
-    ''' Almacén list being the branch's warehouse (ALMACEN PRINCIPAL of sucursal 1), which their filter reads from ALMACENES (issue 232).</summary>
+    ''' Almacén list being the branch's warehouse (ALMACEN PRINCIPAL of sucursal 1), which their filter reads from ALMACENES.</summary>
     <Fact>
     Public Sub PartesDeUnUsuarioVentasListanElAlmacenDeSuSucursal()
         Dim antes = Errores()

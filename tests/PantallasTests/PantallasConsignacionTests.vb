@@ -54,7 +54,7 @@ Public Class PantallasConsignacionTests
     End Sub
 
     ''' <summary>A new consignment whose lines Importar brings from a sheet of codigo_producto, cantidad and precio_unitario (two rows): Aceptar
-    ''' adds both, priced by the customer's list, and Grabar saves them (issue 214).</summary>
+    ''' adds both, priced by the customer's list, and Grabar saves them.</summary>
     <Fact>
     Public Sub Consignacion_con_lineas_importadas_se_graba()
         Dim glosa = "CONSIGNACION " & Now.Ticks, hoja = IO.Path.Combine(IO.Path.GetTempPath(), "consignacion" & Now.Ticks & ".xlsx")

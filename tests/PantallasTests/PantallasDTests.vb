@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
 
-''' <summary>Point-of-sale screens of issue 12 that the quick sale opens and nobody declared (VentaRapidaVale,
+''' <summary>Point-of-sale screens that the quick sale opens and nobody declared (VentaRapidaVale,
 ''' DetalleDescuentoCliente), opened as their callers open them, on a customer the test makes.</summary>
 Public Class PantallasDTests
 

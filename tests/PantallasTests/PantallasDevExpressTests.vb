@@ -4,7 +4,7 @@ Imports DevExpress.XtraBars
 Imports DevExpress.XtraGrid.Views.Grid
 Imports Mantenimientos.Win
 
-''' <summary>Jobs of 006 screens that rest on the DevExpress stand-in (issue 27): a pick in a finder, the bar of a
+''' <summary>Jobs of 006 screens that rest on the DevExpress stand-in: a pick in a finder, the bar of a
 ''' designer that leaves its dock controls undocked, a grid's new-item row, a bound grid given new columns, a pivot's fields
 ''' moved out of the filter area, a checked combo's ticks, a time column, a quantity typed in the product picker.</summary>
 Public Class PantallasDevExpressTests
@@ -233,7 +233,7 @@ Public Class PantallasDevExpressTests
         End Using
     End Sub
 
-    ''' <summary>A new phase saved with the responsible of another phase: both phases have it (issue 69 item 6: the old one lost it).</summary>
+    ''' <summary>A new phase saved with the responsible of another phase: both phases have it (the old one lost it).</summary>
     <Fact>
     Public Sub UnaFaseNuevaSeGrabaConElResponsableDeSuFilaNueva()
         Dim nombre = "FASE DX " & (Now.Ticks Mod 1000000000)

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports DevExpress.XtraBars
 Imports Mantenimientos.Win
 
-''' <summary>Jobs of 006 screens that rest on the DevExpress stand-in's editors (issue 57): radio items of one value, a spin box of
+''' <summary>Jobs of 006 screens that rest on the DevExpress stand-in's editors: radio items of one value, a spin box of
 ''' equal limits, a look-up picked in a grid's new-item row and saved from the bar, the keyboard after a dialog, a grid in a split,
 ''' a zone that the count clears after each line.</summary>
 Public Class PantallasEditoresTests

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
 
-''' <summary>Report and list screens of issue 10 (AnalisisVentas, Movimientos ...) opened as the menu opens them, on data the test makes.</summary>
+''' <summary>Report and list screens (AnalisisVentas, Movimientos ...) opened as the menu opens them, on data the test makes.</summary>
 Public Class PantallasFTests
 
     Public Sub New()

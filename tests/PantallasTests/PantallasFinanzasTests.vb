@@ -2,7 +2,7 @@
 Imports Mantenimientos.Win
 Imports TelviZo.BusinessLogic
 
-''' <summary>Finance screens of issue 61: the compensation's line dialog (293), a saved credit in letters (307) and its document picker,
+''' <summary>Finance screens: the compensation's line dialog (293), a saved credit in letters (307) and its document picker,
 ''' a scheduled supplier invoice received (306) and a purchase line (294), opened as their callers open them.</summary>
 Public Class PantallasFinanzasTests
 
@@ -1070,7 +1070,7 @@ Public Class PantallasFinanzasTests
     End Sub
 
     ''' <summary>Reg. Doc. Ventas: Imprimir in Detallado previews the line of a product without parent, colour or size (2000100001) too: its lines
-    ''' gave them as NULL, which the grouping compares as text (issue 76 item 1).</summary>
+    ''' gave them as NULL, which the grouping compares as text.</summary>
     <Fact>
     Public Sub VentaDetalladaImprimeElProductoSinPadre()
         Dim doc = VentaAlCredito(30D)

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Mantenimientos.Win
 Imports TelviZo.BusinessLogic
 
-''' <summary>Edit screens of issue 10 whose events nobody handled (SucursalesEdit, HD_ClienteEdit, ClienteEdit,
+''' <summary>Edit screens whose events nobody handled (SucursalesEdit, HD_ClienteEdit, ClienteEdit,
 ''' ClientesDatosComplementarios, Man_Documento_Edit, Man_SRI_Autorizacion_Edit, Man_Erp_Acceso_Edit, Transferencias_Parametro,
 ''' ReposicionesLocalEdit), opened as their callers open them, on data the test makes.</summary>
 Public Class PantallasGTests
@@ -150,7 +150,7 @@ Public Class PantallasGTests
         End Try
     End Sub
 
-    ''' <summary>Issue 204: a right ticked in Accesos is the one the program's screen checks: Documentos' Registrar, granted to group
+    ''' <summary>A right ticked in Accesos is the one the program's screen checks: Documentos' Registrar, granted to group
     ''' VENTAS, shows Man_Documento's Nuevo to the user VENTAS; its Auditar, not granted, stays hidden.</summary>
     <Fact>
     Public Sub Man_Erp_Acceso_EditConcedeElAccesoQueLaPantallaConsulta()
@@ -178,7 +178,7 @@ Public Class PantallasGTests
         End Try
     End Sub
 
-    ''' <summary>Issue 212: a right ticked and saved under (TODOS) on the ADMINISTRADOR grant keeps its all-programs line (program 0, type 0).</summary>
+    ''' <summary>A right ticked and saved under (TODOS) on the ADMINISTRADOR grant keeps its all-programs line (program 0, type 0).</summary>
     <Fact>
     Public Sub Man_Erp_Acceso_EditConservaLaLineaDeTodosLosProgramas()
         Try
@@ -194,7 +194,7 @@ Public Class PantallasGTests
         End Try
     End Sub
 
-    ''' <summary>Issue 224: a worker saved in Datos Complementarios del Trabajador (352) with an area, a brand and a store reopens with them
+    ''' <summary>A worker saved in Datos Complementarios del Trabajador (352) with an area, a brand and a store reopens with them
     ''' (the area by its id, not by its place in the list sorted by name).</summary>
     <Fact>
     Public Sub DatosComplementariosTrabajadorEditReabreConSuAreaMarcaYLocal()

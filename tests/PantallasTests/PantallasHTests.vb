@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Mantenimientos.Win
 Imports TelviZo.BusinessLogic
 
-''' <summary>Handlers of the product, promotion and billing screens of issue 10 (part H), run as their callers open the screens.</summary>
+''' <summary>Handlers of the product, promotion and billing screens (part H), run as their callers open the screens.</summary>
 Public Class PantallasHTests
 
     Public Sub New()

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
 
-''' <summary>Issue 10 (ComprasPorFamilia, Planeamiento_BA, ProductosOC) and the faults of PercepcionesEdit and
+''' <summary>ComprasPorFamilia, Planeamiento_BA, ProductosOC and the faults of PercepcionesEdit and
 ''' AnalisisMayorista: the screens opened as their callers open them, on data the test makes.</summary>
 Public Class PantallasITests
 
@@ -172,7 +172,7 @@ Public Class PantallasITests
     End Sub
 
     ''' <summary>Nueva Fase of a plan from a sheet with no fase column (PlanLista hands Planeamiento_BA the imported rows): Grabar puts
-    ''' the lines in the plan's new phase, which opens (issue 69 item 5: they went to phase 0 and no phase opened).</summary>
+    ''' the lines in the plan's new phase, which opens (they went to phase 0 and no phase opened).</summary>
     <Fact>
     Public Sub PlaneamientoBADesdeExcelGrabaLasLineasEnLaFaseNueva()
         Dim plan = CInt(Ejecutar("INSERT INTO plan (titulo, tipo_plan, codigo_estado) VALUES ('PLAN EXCEL', 'R', '01') RETURNING idplan"))
@@ -196,7 +196,7 @@ Public Class PantallasITests
         End Try
     End Sub
 
-    ''' <summary>Issue 196: a plan line opened in ProductoBA (Planeamiento_BA's double-click) is given its brand, sizes, curve, supplier, season
+    ''' <summary>A plan line opened in ProductoBA (Planeamiento_BA's double-click) is given its brand, sizes, curve, supplier, season
     ''' and purchase type; the plan saved and the line opened again, ProductoBA shows them (the line held none of ProductoBA's columns).</summary>
     <Fact>
     Public Sub PlaneamientoBALineaEditadaEnProductoBAReabreConSusDatos()
@@ -255,7 +255,7 @@ Public Class PantallasITests
         End Try
     End Sub
 
-    ''' <summary>Issue 202: the season a plan line is given in ProductoBA (a TEMPORADAS item, as the phase editor's season finder offers) is
+    ''' <summary>The season a plan line is given in ProductoBA (a TEMPORADAS item, as the phase editor's season finder offers) is
     ''' the one the plan grid lists when the phase is opened again (the grid read it as a row of table temporada: blank).</summary>
     <Fact>
     Public Sub PlaneamientoBATemporadaGrabadaEnProductoBAEsLaDeLaGrillaDelPlan()
@@ -283,7 +283,7 @@ Public Class PantallasITests
         End Try
     End Sub
 
-    ''' <summary>Issue 213: two new styles of one plan with the same season, brand, line and purchase type, each saved in ProductoBA, get two
+    ''' <summary>Two new styles of one plan with the same season, brand, line and purchase type, each saved in ProductoBA, get two
     ''' parent codes, so Dashboard BA counts two parents (ProductoBA's load took the sequence again from table producto alone: both got the first).</summary>
     <Fact>
     Public Sub PlaneamientoBADosEstilosGrabadosEnProductoBATienenPadresDistintos()

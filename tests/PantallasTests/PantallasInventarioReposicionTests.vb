@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Mantenimientos.Win
 Imports TelviZo.BusinessLogic
 
-''' <summary>Inventory and replenishment screens of issue 59: the kardex by warehouse, the product picker, the fabric/supplies requirement,
+''' <summary>Inventory and replenishment screens: the kardex by warehouse, the product picker, the fabric/supplies requirement,
 ''' the transformation, the transfers' exits and the kardex recalculation, on products and documents the test makes.</summary>
 Public Class PantallasInventarioReposicionTests
 
@@ -52,7 +52,7 @@ Public Class PantallasInventarioReposicionTests
     End Sub
 
     ''' <summary>Plantillas (413) offers the Kardex's kind by its name; the layout that Nuevo opens (RPTKardexAlmacen's) and Grabar saves is the one
-    ''' that KardexAlmacen (233)'s Imprimir previews with its rows (issue 185: it was saved under 5058, and 233 reads 5022).</summary>
+    ''' that KardexAlmacen (233)'s Imprimir previews with its rows (it was saved under 5058, and 233 reads 5022).</summary>
     <Fact>
     Public Sub PlantillaDelKardexEsLaQueImprimeElKardex()
         Dim p = Producto(Now.AddMinutes(-1))
@@ -101,11 +101,11 @@ Public Class PantallasInventarioReposicionTests
     End Sub
 
     ''' <summary>Requerimientos de Telas - Suministros > Nuevo: the CD is offered as the origin, and a supplies requirement of two lines to the store saves;
-    ''' reopened it is still a transfer and saves again; its list names the store it goes to, and it stays approved, as Nuevo saved it (issue 205).</summary>
+    ''' reopened it is still a transfer and saves again; its list names the store it goes to, and it stays approved, as Nuevo saved it.</summary>
     <Fact>
     Public Sub RequerimientoDeSuministrosDesdeElCDSeGraba()
         Dim glosa = "AVIOS " & Now.Ticks
-        ' a unit of each in the origin the CD offers (CD SUMINISTROS), whose stock the lines are checked against (issue 220)
+        ' a unit of each in the origin the CD offers (CD SUMINISTROS), whose stock the lines are checked against
         For Each p In {"1000100001", "1000100002"} : Parte(511, True, p, 1, 10, Now) : Next
         Confirmando(Sub()
                         Using pantalla As New Tran_Requerimiento_Kardex_Edit_TRF
@@ -279,7 +279,7 @@ Public Class PantallasInventarioReposicionTests
     End Sub
 
     ''' <summary>Transferencias (264): a unit dispatched from ALMACEN PRINCIPAL, received in Recepción de Partes de Salida (210, which opens its
-    ''' parte in ParteEdit), is in ALMACEN TIENDA at the origin's average cost (issue 220).</summary>
+    ''' parte in ParteEdit), is in ALMACEN TIENDA at the origin's average cost.</summary>
     <Fact>
     Public Sub TransferenciaDespachadaYRecepcionadaEntraAlAlmacenDestino()
         Dim p = Producto(Today.AddDays(-1))

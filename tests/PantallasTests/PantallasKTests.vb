@@ -63,7 +63,7 @@ Public Class PantallasKTests
 
     <Fact>
     Public Sub FacturarGuiasMasivaFacturaLasGuiasMarcadasDelClienteEnUnaFactura()
-        ' An order of ten served on two guides of five; Generar Documentos invoices both guides ticked in one invoice (issue 68 item 2).
+        ' An order of ten served on two guides of five; Generar Documentos invoices both guides ticked in one invoice.
         Dim BE As New Pedidos_BE With {.IDPERSONA = 1, .IDALMACEN = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .IMPORTE_TOTAL = 590,
             .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 10, .PRECIO_UNITARIO = 59, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 590}})}
         Dim BL As New Pedidos_BL
@@ -97,7 +97,7 @@ Public Class PantallasKTests
             End Using
             Dim idt = Ejecutar("SELECT idtransaccion FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001'", "@a", antes)
             Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion > @a AND idpersona = 1 AND codigo_documento = '001'", "@a", antes)))
-            ' It holds both guides' lines, which serve the order (issue 68 item 3: its invoice reaches the order).
+            ' It holds both guides' lines, which serve the order (its invoice reaches the order).
             Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM detalle_documento WHERE idtransaccion = @t AND idpedido = @p", "@t", idt, "@p", BE.IDPEDIDO)))
             Assert.Equal(10D, CDec(Ejecutar("SELECT cantidad_atendida FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)))
             ' Each guide is invoiced once, in full, and the screen does not offer it again.

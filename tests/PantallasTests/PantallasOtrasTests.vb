@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports Mantenimientos.Win
 
-''' <summary>Screens of other credentials (issue 52): the product editors that Man_Producto's NuevoProducto opens for
+''' <summary>Screens of other credentials: the product editors that Man_Producto's NuevoProducto opens for
 ''' Demo, Textil and Elrerix.</summary>
 Public Class PantallasOtrasTests
 
@@ -47,7 +47,7 @@ Public Class PantallasOtrasTests
             End Using
             Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM producto WHERE codigo_padre = @c AND codigo_producto <> @c", "@c", cod)))
             Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM producto_caracteristica x JOIN producto p ON p.codigo_producto = x.codigo_producto WHERE p.codigo_padre = @c AND x.iditem = 280202", "@c", cod)))
-            ' Its Nombre Tela (issue 62 item 5).
+            ' Its Nombre Tela.
             Assert.Equal(1, CInt(Ejecutar("SELECT COUNT(*) FROM producto_caracteristica WHERE codigo_producto = @c AND iditem = @t", "@c", cod, "@t", tela)))
         Finally
             Ejecutar("DELETE FROM caracteristica_item WHERE iditem = @t", "@t", tela)
@@ -55,7 +55,7 @@ Public Class PantallasOtrasTests
         End Try
     End Sub
 
-    ''' <summary>A fabric picked again in Producto shows its colours ticked, and saving it with one more ticked adds only that one (issue 62 item 5).</summary>
+    ''' <summary>A fabric picked again in Producto shows its colours ticked, and saving it with one more ticked adds only that one.</summary>
     <Fact>
     Public Sub ProductoTelasEditReabreLaTelaConSusColores()
         Dim cod = "TR" & (DateTime.Now.Ticks Mod 100000).ToString()
@@ -104,7 +104,7 @@ Public Class PantallasOtrasTests
     End Sub
 
     ''' <summary>The product editors of Mestizo (ProductoEdit_Exit) and Fenmedex (Producto_PT_Edit_fenmedex) save a new product with an
-    ''' item of the characteristic their finder requires, Modelo (MODELOS) and Grupo (COORDINADO): those finders listed nothing (issue 69 item 4),
+    ''' item of the characteristic their finder requires, Modelo (MODELOS) and Grupo (COORDINADO): those finders listed nothing,
     ''' and the Fenmedex product did not keep the Grupo it requires.</summary>
     <Fact>
     Public Sub EditoresDeOtrasCredencialesGrabanConElItemQueExigen()
@@ -140,7 +140,7 @@ Public Class PantallasOtrasTests
     End Sub
 
     ''' <summary>A Fenmedex product saved with two colours and two sizes ticked has its four children: the Colores and Tallas finders
-    ''' filled no grid, so no child was made (issue 73 item 4).</summary>
+    ''' filled no grid, so no child was made.</summary>
     <Fact>
     Public Sub ProductoFenmedexGrabaUnHijoPorColorYTalla()
         Dim cod = "FH" & (DateTime.Now.Ticks Mod 100000).ToString()
@@ -161,7 +161,7 @@ Public Class PantallasOtrasTests
                 Next
                 pantalla.Grabar()
             End Using
-            ' each child is a sellable product (not a parent) with its colour and size (issue 73 walk: they came as parents with no colour)
+            ' each child is a sellable product (not a parent) with its colour and size (they came as parents with no colour)
             Assert.Equal("POLO BLANCO L/BLANCO/L/N,POLO BLANCO M/BLANCO/M/N,POLO ROJO L/ROJO/L/N,POLO ROJO M/ROJO/M/N",
                          Ejecutar("SELECT string_agg(producto || '/' || color || '/' || talla || '/' || flag_padre, ',' ORDER BY producto) FROM producto WHERE codigo_padre = @c AND codigo_producto <> @c", "@c", cod))
         Finally
@@ -215,7 +215,7 @@ Public Class PantallasOtrasTests
                 cod = Ctl(pantalla, "txtPadre").EditValue & Ctl(pantalla, "txtSecuencia").EditValue
                 Ctl(pantalla, "btnGrabar").PerformClick()
             End Using
-            ' Its message names the code it saved (issue 62 item 5).
+            ' Its message names the code it saved.
             Assert.Contains(Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = "Nuevo Registro").SelectMany(Function(f) f.Controls.OfType(Of Label)()),
                             Function(l) l.Text = "Se grabo el nuevo Producto: " & cod)
             Assert.Equal(1405, CInt(Ejecutar("SELECT iditem FROM producto_caracteristica WHERE codigo_producto = @c AND idcaracteristica = 30", "@c", cod)))
@@ -238,8 +238,8 @@ Public Class PantallasOtrasTests
     End Sub
 
     ''' <summary>GeneraDocMasivos (66) lists the approved order and invoices it in two parts at its lines' prices, which hold IGV (flag N, as
-    ''' PedidosEdit saves them: precio_publico is the price less IGV): the invoices add up to the order's total (issue 68 item 1); after a save
-    ''' it offers the next invoice and guide numbers (item 6).</summary>
+    ''' PedidosEdit saves them: precio_publico is the price less IGV): the invoices add up to the order's total; after a save
+    ''' it offers the next invoice and guide numbers.</summary>
     <Fact>
     Public Sub GeneraDocMasivosFacturaEnDosPartesLosPreciosDelPedido()
         Dim BL As New TelviZo.BusinessLogic.Pedidos_BL
@@ -272,7 +272,7 @@ Public Class PantallasOtrasTests
     End Sub
 
     ''' <summary>GeneraDocMasivos (66) after a save shows the lines of the order its list then focuses, and a second Nuevo invoices that order
-    ''' with its own lines, seller and discount (issue 73 item 1: the invoiced order's lines stayed on screen under the next order).</summary>
+    ''' with its own lines, seller and discount (the invoiced order's lines stayed on screen under the next order).</summary>
     <Fact>
     Public Sub GeneraDocMasivosTrasGrabarFacturaElPedidoEnfocadoConSusLineas()
         Dim a As New Pedidos_BE With {.IDPERSONA = 3, .IDALMACEN = 1, .IDSUCURSAL = 1, .IDVENDEDOR = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "003", .FLAG_PRECIO_IMPONIBLE = "N", .IMPORTE_TOTAL = 179.8D,
@@ -312,7 +312,7 @@ Public Class PantallasOtrasTests
             Next
         End Using
         Assert.Equal("5.90 173.90", CStr(Ejecutar("SELECT SUM(importe_descuento) || ' ' || SUM(importe_total) FROM cabecera_documento WHERE idpedido = @p", "@p", ped.IDPEDIDO)))
-        ' Before each Nuevo the screen shows the discount and total that part is saved with (issue 76 item 3: the first showed 0.00 and 89.90).
+        ' Before each Nuevo the screen shows the discount and total that part is saved with (the first showed 0.00 and 89.90).
         Assert.Equal("5.90 84.00,0.00 89.90,", mostrado)
     End Sub
 
@@ -363,8 +363,8 @@ Public Class PantallasOtrasTests
     End Sub
 
     ''' <summary>Ecuador's Reg. Doc. Ventas (Tran_Documento_Venta_Ecuador_Edit, credential mantenimientos_Ecuador): a sale saved on
-    ''' a warehouse reopens on it, and Imprimir previews its line through the template of the document's series (issue 62 item 3), the
-    ''' template that the seeded series of the FACTURA holds (issue 69 item 3: it had none, and Imprimir stopped on DBNull to String).</summary>
+    ''' a warehouse reopens on it, and Imprimir previews its line through the template of the document's series, the
+    ''' template that the seeded series of the FACTURA holds (it had none, and Imprimir stopped on DBNull to String).</summary>
     <Fact>
     Public Sub VentaDeEcuadorReabreEnSuAlmacenYSeImprime()
         Dim id = 0
@@ -377,7 +377,7 @@ Public Class PantallasOtrasTests
                 Assert.Equal("1", CStr(Ctl(pantalla, "busAlmacen").Codigo))
                 pantalla.Imprimir()
                 Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Text = "Documento de venta")
-                Assert.Contains("1000100001  JEAN CLASICO AZUL 30", vista.Controls.OfType(Of TextBox).Single().Text)   ' the line's description (issue 73)
+                Assert.Contains("1000100001  JEAN CLASICO AZUL 30", vista.Controls.OfType(Of TextBox).Single().Text)   ' the line's description
                 vista.Close()
             End Using
         Finally
@@ -433,7 +433,7 @@ Public Class PantallasOtrasTests
         End Try
     End Sub
 
-    ''' <summary>The Ecuador sale takes each seeded customer's own seller (issue 73 item 5: TORTEVEX had none, and Grabar Venta
+    ''' <summary>The Ecuador sale takes each seeded customer's own seller (TORTEVEX had none, and Grabar Venta
     ''' stopped on CInt("") of the disabled seller box).</summary>
     <Fact>
     Public Sub VentaDeEcuadorTomaElVendedorDeCadaCliente()

@@ -1,6 +1,6 @@
 Imports Mantenimientos.Win
 
-''' <summary>Product maintenance (Inventarios > Productos, issue 33): a new product and its edit through Man_Producto_Edit as
+''' <summary>Product maintenance (Inventarios > Productos): a new product and its edit through Man_Producto_Edit as
 ''' Man_Producto's Nuevo and Editar open it, with the product's message to the online store's queue.</summary>
 Public Class PantallasProductoTests
 

@@ -49,7 +49,7 @@ Public Class ProduccionTests
         Assert.Null(OrdenDesarrollo_BL.Validar_Codigo_Idod(BE.codigo))
     End Sub
 
-    ''' <summary>Orden de Producción (ProductosProceso) lists an order of two products once (issue 62 item 4).</summary>
+    ''' <summary>Orden de Producción (ProductosProceso) lists an order of two products once.</summary>
     <Fact>
     Public Sub Orden_de_dos_productos_se_lista_una_vez()
         Dim BL As New Produccion_BL
@@ -60,7 +60,7 @@ Public Class ProduccionTests
         Assert.Single(BL.traerTodos(Today, Today).Select("IDOT = " & BE.IDOT))
     End Sub
 
-    ''' <summary>Presupuestado vs Ejecutado (Textil, 283) counts an order's consumption once, not once per product line (issue 215 item 2).</summary>
+    ''' <summary>Presupuestado vs Ejecutado (Textil, 283) counts an order's consumption once, not once per product line.</summary>
     <Fact>
     Public Sub Presupuestado_ejecutado_textil_cuenta_el_consumo_una_vez()
         Dim BE As New Produccion_BE With {.FECHA_INICIO = Today, .FECHA_CIERRE = Today.AddDays(20), .GLOSA = "LOTE CONSUMO", .CODIGO_ESTADO = "01",

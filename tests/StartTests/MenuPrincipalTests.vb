@@ -237,7 +237,7 @@ Public Class MenuPrincipalTests
     End Function
 
     ''' <summary>A dialog that fails while it is being shown (here a disposed one: Mono has disabled the other windows and
-    ''' enables them only when the dialog's loop ends) leaves the main window enabled once the program is idle (issue 62 item 1).</summary>
+    ''' enables them only when the dialog's loop ends) leaves the main window enabled once the program is idle.</summary>
     <Fact>
     Public Sub UnDialogoQueFallaAlMostrarseNoDejaLaVentanaDesactivada()
         Using principal As New Principal
