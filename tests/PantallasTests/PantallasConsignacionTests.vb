@@ -425,7 +425,7 @@ Public Class PantallasConsignacionTests
     ''' <summary>Liquidación de Consignaciones (25, its menu row) with customer 15's consignments listed.</summary>
     Private Shared Function LiquidacionDelCliente(principal As Principal) As LiquidiacionConsignaciones
         Dim liquidacion As LiquidiacionConsignaciones = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "LiquidiacionConsignaciones"))
-        Ctl(liquidacion, "deFechaFin").EditValue = Today.AddDays(1)   ' Al: tomorrow, as the issue's user gave it
+        Ctl(liquidacion, "deFechaFin").EditValue = Today.AddDays(1)   ' Al: tomorrow
         Ctl(liquidacion, "cboClientes").Codigo = "15"
         Terminado(Ctl(liquidacion, "BackgroundWorker1"))
         Return liquidacion
