@@ -517,10 +517,10 @@ Partial Public Class ReposicionesLocalEdit
 
 
             'ciclo de despacho
-            Dim arrayCicloDespacho As String()
-            ' Despite its name, this splits the order-day string, so the gaps computed below are
+            Dim diasPedido As String()
+            ' This splits the order-day string, so the gaps computed below are
             ' between consecutive order days.
-            arrayCicloDespacho = cicloPedidoSemanaSiguiente.Split("-")
+            diasPedido = cicloPedidoSemanaSiguiente.Split("-")
 
 
             Dim sDia As String
@@ -534,12 +534,12 @@ Partial Public Class ReposicionesLocalEdit
 
             Dim nuevod1 As Integer = 0
 
-            For Each dia In arrayCicloDespacho
+            For Each dia In diasPedido
 
                 sDia = dia
                 ' The last element has no successor; its gap back to the first day is handled
                 ' after the loop.
-                If (ind1 < arrayCicloDespacho.Length - 1) Then
+                If (ind1 < diasPedido.Length - 1) Then
                     Select Case sDia
                         Case "L"
                             vd1 = 1
@@ -563,7 +563,7 @@ Partial Public Class ReposicionesLocalEdit
                     ind1 = ind1 + 1
                     ' ind1 is advanced before the lookup, so this reads the next element of the
                     ' pair.
-                    Select Case arrayCicloDespacho(ind1)
+                    Select Case diasPedido(ind1)
                         Case "L"
                             vd2 = 1
                         Case "M"
@@ -605,12 +605,12 @@ Partial Public Class ReposicionesLocalEdit
             ' When the last order day is Sunday, the closing gap is the first order day's code,
             ' i.e. the days from Sunday to it.
             If vd2 = 7 Then
-                rollingDays = rollingDays & "-" & (Array.IndexOf(New String() {"L", "M", "MI", "J", "V", "S", "D"}, arrayCicloDespacho(0)) + 1).ToString()
+                rollingDays = rollingDays & "-" & (Array.IndexOf(New String() {"L", "M", "MI", "J", "V", "S", "D"}, diasPedido(0)) + 1).ToString()
             Else
                 'calculando el ultimo dia
                 'calculo cuantos dias posicionado en el domingo estamos
                 'para luego sumar adelante los dias que faltan hacia el primer dia
-                Dim primerDia As String = arrayCicloDespacho(0)
+                Dim primerDia As String = diasPedido(0)
 
                 Select Case primerDia
 
