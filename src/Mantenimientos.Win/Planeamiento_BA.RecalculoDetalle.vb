@@ -92,8 +92,8 @@ Partial Public Class Planeamiento_BA
 
             If (gvDetalle.GetFocusedRowCellValue("tallas").ToString <> "") Then
                 Dim count As Integer = 0
-                Dim iniciador As String
-                For Each iniciador In (gvDetalle.GetFocusedRowCellValue("tallas").ToString).Split("-")
+                Dim talla As String
+                For Each talla In (gvDetalle.GetFocusedRowCellValue("tallas").ToString).Split("-")
 
                     curva = "1" & "-" & curva
                     count = count + 1
