@@ -47,13 +47,13 @@ Public Class LiquidiacionConsignaciones
             Next
             TBDet.AcceptChanges()
 
-            Dim vedr() As DataRow
+            Dim filasSinCantidad() As DataRow
             Dim r As DataRow
             ' Rows with nothing consigned are dropped. Select returns an array, so removing from
             ' Rows while looping over it is allowed.
-            vedr = TBDet.Select("cantidad<=0")
-            For i As Integer = 0 To vedr.Length - 1
-                r = vedr(i)
+            filasSinCantidad = TBDet.Select("cantidad<=0")
+            For i As Integer = 0 To filasSinCantidad.Length - 1
+                r = filasSinCantidad(i)
                 TBDet.Rows.Remove(r)
             Next
             TBDet.AcceptChanges()
