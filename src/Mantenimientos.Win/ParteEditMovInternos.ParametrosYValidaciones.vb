@@ -211,44 +211,44 @@ Partial Public Class ParteEditMovInternos
             txtObs.EditValue = "GENERAR PARTE DE SALIDA DEL REQUERIMIENTO N° " & Documento_Referencia
             TB_Req = Requerimiento_Kardex_BL.Listar_Todos_Detalles(_IdRequerimiento)
             Dim dc As DataRow
-            Dim drw_nea As DataRow
+            Dim filaDetalle As DataRow
             For Each dc In TB_Req.Rows
                 ' Only lines not yet fully attended become issue lines. A line whose attended
                 ' quantity equals the requested one is skipped.
                 If dc("cantidad") <> (dc("cantidad_atendida")) Then
-                    drw_nea = TB.NewRow
-                    drw_nea("codigo_producto") = dc("codigo_producto")
-                    drw_nea("producto") = dc("producto")
-                    drw_nea("codigo_unimed") = dc("codigo_unimed")
+                    filaDetalle = TB.NewRow
+                    filaDetalle("codigo_producto") = dc("codigo_producto")
+                    filaDetalle("producto") = dc("producto")
+                    filaDetalle("codigo_unimed") = dc("codigo_unimed")
                     ' Stock is read for the requisition's warehouse, the same one just set in
                     ' cbAlmacen.
-                    drw_nea("stock_fecha") = Almancen_Saldo_BL.Obtener_Stock_Fecha(dc("codigo_producto"), BE_Req.IdAlmacen)
+                    filaDetalle("stock_fecha") = Almancen_Saldo_BL.Obtener_Stock_Fecha(dc("codigo_producto"), BE_Req.IdAlmacen)
                     ' Caps the pending quantity by the stock on hand, and never goes below zero
                     ' stock. For example, with 10 requested and 4 attended, 6 are pending: stock 5
                     ' gives 5, stock 8 gives 6, and stock 0 or -2 gives 0.
-                    drw_nea("cantidad") = IIf(
-                                                drw_nea("stock_fecha") <= 0, 0,
+                    filaDetalle("cantidad") = IIf(
+                                                filaDetalle("stock_fecha") <= 0, 0,
                                                 IIf(
-                                                    ((dc("cantidad") - dc("cantidad_atendida")) > drw_nea("stock_fecha")),
-                                                    drw_nea("stock_fecha"),
+                                                    ((dc("cantidad") - dc("cantidad_atendida")) > filaDetalle("stock_fecha")),
+                                                    filaDetalle("stock_fecha"),
                                                     dc("cantidad") - dc("cantidad_atendida")
                                                     )
                                                 )
 
-                    drw_nea("cantidad_oc") = 0.0
-                    drw_nea("cantidad_atendida_orden_compra") = 0.0
+                    filaDetalle("cantidad_oc") = 0.0
+                    filaDetalle("cantidad_atendida_orden_compra") = 0.0
                     ' Both the requisition quantity and the attended-requisition quantity hold the
                     ' full pending amount, not the capped quantity, so they can exceed "cantidad"
                     ' when stock is short.
-                    drw_nea("cantidad_req") = dc("cantidad") - dc("cantidad_atendida")
-                    drw_nea("cantidad_atendida_requerimiento") = dc("cantidad") - dc("cantidad_atendida")
-                    drw_nea("precio_unitario") = 0.0
-                    drw_nea("costo_movimiento") = 0.0
-                    drw_nea("idorden") = 0
-                    drw_nea("idrequerimiento") = _IdRequerimiento
-                    drw_nea("partida") = dc("partida")
-                    drw_nea("codigo_compra") = dc("codigo_compra")
-                    TB.Rows.Add(drw_nea)
+                    filaDetalle("cantidad_req") = dc("cantidad") - dc("cantidad_atendida")
+                    filaDetalle("cantidad_atendida_requerimiento") = dc("cantidad") - dc("cantidad_atendida")
+                    filaDetalle("precio_unitario") = 0.0
+                    filaDetalle("costo_movimiento") = 0.0
+                    filaDetalle("idorden") = 0
+                    filaDetalle("idrequerimiento") = _IdRequerimiento
+                    filaDetalle("partida") = dc("partida")
+                    filaDetalle("codigo_compra") = dc("codigo_compra")
+                    TB.Rows.Add(filaDetalle)
                 End If
             Next
 
