@@ -36,51 +36,51 @@ Partial Public Class ParteEditMovInternos_BK
         Else
             ' The picker is held as Object so the three dialog types can be set up with the same
             ' property names. A property missing on the chosen type fails only at run time.
-            Dim ow As Object
+            Dim selectorProductos As Object
             If agregarVarios Then
-                ow = New ProductosVarios
-                ow.agregarVarios = agregarVarios
-                ow.idalmacen = cbAlmacen.EditValue
+                selectorProductos = New ProductosVarios
+                selectorProductos.agregarVarios = agregarVarios
+                selectorProductos.idalmacen = cbAlmacen.EditValue
                 ' Document code "007" skips stock validation in the picker.
-                ow.NoValidaStock = IIf(Codigo_Documento = "007", True, False)
-                ow.flag_cantidad_cero = cbMovimiento.GetColumnValue("flag_cero")
-                ow.TBdet = TB
+                selectorProductos.NoValidaStock = IIf(Codigo_Documento = "007", True, False)
+                selectorProductos.flag_cantidad_cero = cbMovimiento.GetColumnValue("flag_cero")
+                selectorProductos.TBdet = TB
             Else
                 If (FlagCambioCodigo) Then
-                    ow = New ProductosInventariosCambioCodigo
-                    ow.idalmacen = cbAlmacen.EditValue
-                    ow.tipoCambio = txtTipoCambio.EditValue
-                    ow.flag_cantidad_cero = cbMovimiento.GetColumnValue("flag_cero")
-                    ow.codigo_moneda = cbMoneda.EditValue
+                    selectorProductos = New ProductosInventariosCambioCodigo
+                    selectorProductos.idalmacen = cbAlmacen.EditValue
+                    selectorProductos.tipoCambio = txtTipoCambio.EditValue
+                    selectorProductos.flag_cantidad_cero = cbMovimiento.GetColumnValue("flag_cero")
+                    selectorProductos.codigo_moneda = cbMoneda.EditValue
                 Else
-                    ow = New ProductosInvetarios
-                    ow.NoValidaStock = IIf(Codigo_Documento = "007", True, False)
-                    ow.idalmacen = cbAlmacen.EditValue
-                    ow.TBCategoriasAlmacen = TBCategoriasAlmacen
+                    selectorProductos = New ProductosInvetarios
+                    selectorProductos.NoValidaStock = IIf(Codigo_Documento = "007", True, False)
+                    selectorProductos.idalmacen = cbAlmacen.EditValue
+                    selectorProductos.TBCategoriasAlmacen = TBCategoriasAlmacen
                     ' Codes "007" and "040" are entries ("E"); every other code is an exit ("S").
-                    ow.entrada_salida = IIf(Codigo_Documento = "007" Or Codigo_Documento = "040", "E", "S")
-                    ow.flag_cantidad_cero = cbMovimiento.GetColumnValue("flag_cero")
-                    ow.flag_partida_consumo = cbMovimiento.GetColumnValue("flag_partida_consumo")
+                    selectorProductos.entrada_salida = IIf(Codigo_Documento = "007" Or Codigo_Documento = "040", "E", "S")
+                    selectorProductos.flag_cantidad_cero = cbMovimiento.GetColumnValue("flag_cero")
+                    selectorProductos.flag_partida_consumo = cbMovimiento.GetColumnValue("flag_partida_consumo")
 
                     'Planificación
                     If General.CredencialSistema = General.eCredencial.Telvizo_Finanzas Then
                         ' Under the finance credential, movement 70 limits the picker to category
                         ' "06".
                         If cbMovimiento.EditValue = 70 Then
-                            ow.categoria = "06"
+                            selectorProductos.categoria = "06"
                         End If
                     End If
                 End If
 
             End If
 
-            ow.ShowDialog()
+            selectorProductos.ShowDialog()
             Dim htTabla As New Hashtable
             Dim costo_promedio As Decimal = 0
             ' Tag "1" means the picker was accepted. Any other value clears agregarVarios, which
             ' ends the repeat call at the end.
-            If ow.Tag = "1" Then
-                For Each Row As DataRow In ow.Filas
+            If selectorProductos.Tag = "1" Then
+                For Each Row As DataRow In selectorProductos.Filas
                     Dim Filas() As DataRow
                     If IsDBNull(Row.Item("codigo_producto_conversion")) OrElse Row.Item("codigo_producto_conversion") = Nothing Then
                         Filas = TB.Select("codigo_producto='" & Row.Item("codigo_producto") & "'")
@@ -89,12 +89,12 @@ Partial Public Class ParteEditMovInternos_BK
                     End If
 
                     ' A product already in TB is not added twice. Its existing lines get more
-                    ' quantity: ow.cantidad in multi-add mode, otherwise 1 whatever quantity was
+                    ' quantity: selectorProductos.cantidad in multi-add mode, otherwise 1 whatever quantity was
                     ' picked. Their costs are not recalculated.
                     If Filas.Length > 0 Then
                         For Each NewRow As DataRow In Filas
                             If agregarVarios Then
-                                NewRow.Item("cantidad") = NewRow.Item("cantidad") + ow.cantidad
+                                NewRow.Item("cantidad") = NewRow.Item("cantidad") + selectorProductos.cantidad
                             Else
                                 NewRow.Item("cantidad") = NewRow.Item("cantidad") + 1
                             End If
@@ -116,7 +116,7 @@ Partial Public Class ParteEditMovInternos_BK
                         NewRow.Item("codigo_unimed") = Row.Item("codigo_unimed")
 
                         If agregarVarios Then
-                            NewRow.Item("cantidad") = ow.cantidad
+                            NewRow.Item("cantidad") = selectorProductos.cantidad
                         Else
                             NewRow.Item("cantidad") = Row.Item("cantidad")
                         End If
@@ -176,11 +176,11 @@ Partial Public Class ParteEditMovInternos_BK
                         If General.CredencialSistema <> General.eCredencial.Telvizo_Finanzas Then
                             ' The partida is set only outside the finance credential. A DBNull
                             ' partida from the picker is stored as "".
-                            NewRow.Item("partida") = IIf(IsDBNull(ow.Partida), "", ow.Partida)
+                            NewRow.Item("partida") = IIf(IsDBNull(selectorProductos.Partida), "", selectorProductos.Partida)
                         End If
 
                         NewRow.Item("idmaquinaria") = Row.Item("idmaquinaria")
-                        NewRow.Item("iditem_frente") = ow.frente
+                        NewRow.Item("iditem_frente") = selectorProductos.frente
 
                         If agregarVarios Then
                             NewRow.Item("codigo_compra") = ""
@@ -276,10 +276,10 @@ Partial Public Class ParteEditMovInternos_BK
                                             NewRow.Item("idorden") = 0
                                             NewRow.Item("idrequerimiento") = 0
                                             If General.CredencialSistema <> General.eCredencial.Telvizo_Finanzas Then
-                                                NewRow.Item("partida") = ow.Partida
+                                                NewRow.Item("partida") = selectorProductos.Partida
                                             End If
 
-                                            NewRow.Item("idmaquinaria") = ow.maquinaria
+                                            NewRow.Item("idmaquinaria") = selectorProductos.maquinaria
                                             NewRow.Item("codigo_compra") = ""
                                             NewRow.Item("stock_fecha") = Almacen_BL.ConsultarStockPorAlmacenPorCodigo(cbAlmacen.EditValue, BeEnv.Codigo_Producto)
                                             NewRow.Item("botellas") = 0
