@@ -133,13 +133,13 @@ Inherits DevExpress.XtraEditors.XtraForm
                     If _IdRegistro = 0 Then
                         ' The same EnviarColaMQ instance is given to Kardex_BL.Nuevo and is reused
                         ' below for the balance cross-check queue.
-                        Dim ap3 As New EnviarColaMQ
-                        Dim id As Integer = Kardex_BL.Nuevo(BE, BEMovInverso, BEVou, BE_Req, ap3)
+                        Dim colaMQ As New EnviarColaMQ
+                        Dim id As Integer = Kardex_BL.Nuevo(BE, BEMovInverso, BEVou, BE_Req, colaMQ)
                         If id > 0 Then
                             actualizaKardex()
                             '/ - Cruce de Saldos (Lote,Guias x despachar)
                             If General.ListaDetMQ_Valor And General.ListaDetMQ.Count > 0 And BE.IdAlmacen = 196 Then
-                                ap3.sendQueue("cruce_saldos_up" & General.PrefijoColas, General.ListaDetMQ, "", General.ConexionMQ, General.ConexionMQSQLCompact, Definiciones.Maquina)
+                                colaMQ.sendQueue("cruce_saldos_up" & General.PrefijoColas, General.ListaDetMQ, "", General.ConexionMQ, General.ConexionMQSQLCompact, Definiciones.Maquina)
                                 General.ListaDetMQ.Clear()
                             End If
                             If General.CredencialSistema = General.eCredencial.Ralvodex Then
