@@ -89,8 +89,8 @@ Partial Public Class Man_Producto_Edit
     ''' screens send theirs (pedidos_up).
     ''' </summary>
     Private Sub EnviarProducto()
-        Dim correr As New RabbitMQ.EnviarColaMQ
-        correr.sendQueue("productos_up" & General.PrefijoColas, Me.BE, "", General.ConexionMQ, General.ConexionMQSQLCompact, Definiciones.Maquina)
+        Dim colaMQ As New RabbitMQ.EnviarColaMQ
+        colaMQ.sendQueue("productos_up" & General.PrefijoColas, Me.BE, "", General.ConexionMQ, General.ConexionMQSQLCompact, Definiciones.Maquina)
     End Sub
 
     ''' <summary>An updated product goes to the online store the same way.</summary>
