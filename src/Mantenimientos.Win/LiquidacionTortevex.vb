@@ -106,15 +106,15 @@ Public Class LiquidacionTortevex
             Me.Text = "Lista Consignaciones"
             deFechaInicio.EditValue = New Date(Now.Year, Now.Month, 1)
             deFechaFin.EditValue = Now
-            Dim ColorFah() As DataRow = TB_Estados.Select("codigo_estado='10'")
+            Dim estadoCerrado() As DataRow = TB_Estados.Select("codigo_estado='10'")
             ' The three format conditions are indexed in designer order: 0 is status "10", 1 is
             ' "05" and 2 is "23". If a status has no row in TB_Estados, indexing (0) throws, the
             ' catch shows the alert, and the first Actualizar is skipped.
-            GridView1.FormatConditions(0).Appearance.BackColor = Color.FromArgb(ColorFah(0).Item("id_color"))
+            GridView1.FormatConditions(0).Appearance.BackColor = Color.FromArgb(estadoCerrado(0).Item("id_color"))
             Dim Colorfacturado() As DataRow = TB_Estados.Select("codigo_estado='05'")
             GridView1.FormatConditions(1).Appearance.BackColor = Color.FromArgb(Colorfacturado(0).Item("id_color"))
-            Dim Colorano() As DataRow = TB_Estados.Select("codigo_estado='23'")
-            GridView1.FormatConditions(2).Appearance.BackColor = Color.FromArgb(Colorano(0).Item("id_color"))
+            Dim estadoPorAprobar() As DataRow = TB_Estados.Select("codigo_estado='23'")
+            GridView1.FormatConditions(2).Appearance.BackColor = Color.FromArgb(estadoPorAprobar(0).Item("id_color"))
 
             Actualizar()
         Catch ex As Exception
