@@ -305,16 +305,16 @@ Public Class ListaProductosProduccion
 
         Try
 
-            Dim oreg1 As DataRow()
+            Dim estadoActivo As DataRow()
             ' FormatConditions(0) is the '01' rule and (1) is the '02' rule, in the order the
             ' designer adds them. TB_Estados must hold a row for each code, or indexing (0) throws
             ' and the alert is shown.
-            oreg1 = General.TB_Estados.Select("codigo_estado='01'")
-            Me.gvProducto.FormatConditions(0).Appearance.BackColor = System.Drawing.Color.FromArgb(oreg1(0).Item("id_color"))
+            estadoActivo = General.TB_Estados.Select("codigo_estado='01'")
+            Me.gvProducto.FormatConditions(0).Appearance.BackColor = System.Drawing.Color.FromArgb(estadoActivo(0).Item("id_color"))
 
-            Dim oreg2 As DataRow()
-            oreg2 = General.TB_Estados.Select("codigo_estado='02'")
-            Me.gvProducto.FormatConditions(1).Appearance.BackColor = System.Drawing.Color.FromArgb(oreg2(0).Item("id_color"))
+            Dim estadoInactivo As DataRow()
+            estadoInactivo = General.TB_Estados.Select("codigo_estado='02'")
+            Me.gvProducto.FormatConditions(1).Appearance.BackColor = System.Drawing.Color.FromArgb(estadoInactivo(0).Item("id_color"))
 
             cbCategoria.Properties.DataSource = FamiliaCategoria_BL.Lista_CB("")
 
