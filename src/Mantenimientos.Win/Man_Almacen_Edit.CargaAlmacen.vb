@@ -58,13 +58,13 @@ Partial Class Man_Almacen_Edit
             TBAlmacenesColas.Columns.Add("flag_mayorista", GetType(String))
             TBAlmacenesColas.Columns.Add("flag_concesionario", GetType(String))
 
-            Dim fil8 As DataRow
-            For Each fil8 In TBAlmacenesColas.Rows
+            Dim filaCola As DataRow
+            For Each filaCola In TBAlmacenesColas.Rows
                 ' Defaults for every movement row, so unassigned rows carry "N" rather than DBNull
                 ' in the flag columns.
-                fil8("ok") = False
-                fil8("flag_mayorista") = "N"
-                fil8("flag_concesionario") = "N"
+                filaCola("ok") = False
+                filaCola("flag_mayorista") = "N"
+                filaCola("flag_concesionario") = "N"
             Next
             TBAlmacenesColas.AcceptChanges()
 
