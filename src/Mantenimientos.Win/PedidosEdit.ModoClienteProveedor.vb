@@ -84,7 +84,7 @@ Partial Public Class PedidosEdit
     ''' </summary>
     Public Sub BuscarValores(ByVal valor As String)
         Dim contCarac As Integer = 0
-        Dim break1 As Integer = 0
+        Dim posicionPrimerGuion As Integer = 0
 
         For j As Integer = 0 To valor.Length - 1
 
@@ -92,9 +92,9 @@ Partial Public Class PedidosEdit
                 contCarac += 1
                 If contCarac = 1 Then
                     Secuencia = valor.Substring(0, j)
-                    break1 = j
+                    posicionPrimerGuion = j
                 ElseIf contCarac = 2 Then
-                    Ubigeo = valor.Substring(break1 + 1, j - break1 - 1)
+                    Ubigeo = valor.Substring(posicionPrimerGuion + 1, j - posicionPrimerGuion - 1)
                     Agencia = valor.Substring(j + 1, valor.Length - j - 1)
                     Exit For
                 End If
