@@ -186,8 +186,8 @@ Partial Public Class VentaRapidaRetailEC
         Dim Consecutivo As Integer = 0
         Dim Existente As Boolean = False
         Dim TransaccionCompleta As Boolean = False
-        Dim vProVDO2 As Decimal = 0.0
-        Dim vP2DO As Decimal = 0.0
+        Dim precioOfertaSegundo As Decimal = 0.0
+        Dim porcentajeDescuentoSegundo As Decimal = 0.0
 
         ' The pairing pass does not read PRO2DO_1 or PRO2DO_2. Any OK row may be tried as a
         ' first or a second item.
@@ -236,8 +236,8 @@ Partial Public Class VentaRapidaRetailEC
                                 For Each l2 In pr.CATEGORIASLINEAS2
                                     If dr2do("IDLINEA") = l2.IDLINEA Then
                                         TransaccionCompleta = True
-                                        vP2DO = l2.DESCUENTO
-                                        vProVDO2 = l2.PRECIO_OFERTA
+                                        porcentajeDescuentoSegundo = l2.DESCUENTO
+                                        precioOfertaSegundo = l2.PRECIO_OFERTA
                                         Exit For
                                     End If
                                 Next
@@ -247,8 +247,8 @@ Partial Public Class VentaRapidaRetailEC
                                 For Each l2 In pr.CATEGORIASLINEAS2
                                     If dr2do("IDLINEA") = l2.IDLINEA AndAlso pr.CARACTERISTICAS.Any(Function(nom) nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA1") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA2") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA3") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA4") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA5")) Then
                                         TransaccionCompleta = True
-                                        vP2DO = l2.DESCUENTO
-                                        vProVDO2 = l2.PRECIO_OFERTA
+                                        porcentajeDescuentoSegundo = l2.DESCUENTO
+                                        precioOfertaSegundo = l2.PRECIO_OFERTA
                                         Exit For
 
                                     End If
@@ -259,8 +259,8 @@ Partial Public Class VentaRapidaRetailEC
                                 For Each l2 In pr.PRODUCTO2
                                     If dr2do("CODIGO_PADRE") = l2.CODIGO_PRODUCTO Then
                                         TransaccionCompleta = True
-                                        vP2DO = l2.DESCUENTO
-                                        vProVDO2 = l2.PRECIO_OFERTA
+                                        porcentajeDescuentoSegundo = l2.DESCUENTO
+                                        precioOfertaSegundo = l2.PRECIO_OFERTA
                                         Exit For
                                     End If
                                 Next
@@ -270,8 +270,8 @@ Partial Public Class VentaRapidaRetailEC
                                 For Each l2 In pr.PRODUCTO2
                                     If dr2do("CODIGO_PADRE") = l2.CODIGO_PRODUCTO AndAlso pr.CARACTERISTICAS.Any(Function(nom) nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA1") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA2") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA3") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA4") OrElse nom.NOMBRE_CARACTERISTICA = dr2do("CARACTERISTICA5")) Then '06072022
                                         TransaccionCompleta = True
-                                        vP2DO = l2.DESCUENTO
-                                        vProVDO2 = l2.PRECIO_OFERTA
+                                        porcentajeDescuentoSegundo = l2.DESCUENTO
+                                        precioOfertaSegundo = l2.PRECIO_OFERTA
                                         Exit For
                                     End If
                                 Next
@@ -287,19 +287,19 @@ Partial Public Class VentaRapidaRetailEC
                                     ' row's price. For example, price 50 and offer 40 give 100
                                     ' - 4000/50 = 20. A nonzero unit price on the second row
                                     ' is assumed.
-                                    vP2DO = 100 - (((vProVDO2) * 100) / (dr2do("precio_unitario")))
+                                    porcentajeDescuentoSegundo = 100 - (((precioOfertaSegundo) * 100) / (dr2do("precio_unitario")))
 
                                 ElseIf pr.PARAMETROS.FLAG_GRATIS = "S" Then
                                     ' This reduces to p2/(p1+p2)*100. For example, p1 = 60 and
                                     ' p2 = 40 give 40.
-                                    vP2DO = 100 - ((dr("precio_unitario") * (dr("precio_unitario") / (dr("precio_unitario") + dr2do("precio_unitario")))) / dr("precio_unitario") * 100)
+                                    porcentajeDescuentoSegundo = 100 - ((dr("precio_unitario") * (dr("precio_unitario") / (dr("precio_unitario") + dr2do("precio_unitario")))) / dr("precio_unitario") * 100)
                                 End If
 
                                 ' A pair is applied only if the new percentage beats the one
                                 ' already on both rows. Rows that earlier promotions gave an
                                 ' equal or larger share keep it. proc_descuento_2DO_Motor must
                                 ' already hold a number on every row.
-                                If dr("proc_descuento_2DO_Motor") < vP2DO And dr2do("proc_descuento_2DO_Motor") < vP2DO Then
+                                If dr("proc_descuento_2DO_Motor") < porcentajeDescuentoSegundo And dr2do("proc_descuento_2DO_Motor") < porcentajeDescuentoSegundo Then
                                     'ACTUALIZAR TABLA
                                     Consecutivo = Consecutivo + 1
                                     ' Consumes the second row so that later first rows cannot
@@ -308,9 +308,9 @@ Partial Public Class VentaRapidaRetailEC
 
                                     If pr.PARAMETROS.FLAG_GRATIS = "S" Then
                                         dr("idmotor_2DO") = pr.IDMOTOR
-                                        dr("proc_descuento_2DO") = vP2DO 'Agregado 13022025
+                                        dr("proc_descuento_2DO") = porcentajeDescuentoSegundo 'Agregado 13022025
 
-                                        dr("proc_descuento_2DO_Motor") = vP2DO
+                                        dr("proc_descuento_2DO_Motor") = porcentajeDescuentoSegundo
                                         ' descuento_2DO holds the amount left to charge. With
                                         ' 60/40 the first line pays 60*0.6 = 36 and the second
                                         ' pays 60*0.4 = 24. Together they pay 60, which is the
@@ -321,29 +321,29 @@ Partial Public Class VentaRapidaRetailEC
                                         dr("idmotor_2DO") = pr.IDMOTOR
                                         ' Outside the free case the first item is charged in
                                         ' full, so no percentage is shown for it. The Motor
-                                        ' column still records vP2DO for later comparisons.
+                                        ' column still records porcentajeDescuentoSegundo for later comparisons.
                                         dr("proc_descuento_2DO") = 0
-                                        dr("proc_descuento_2DO_Motor") = vP2DO
+                                        dr("proc_descuento_2DO_Motor") = porcentajeDescuentoSegundo
                                         dr("descuento_2DO") = dr("precio_unitario")
                                         dr("glosa_descuento_2DO") = pr.GLOSA & " - " & Consecutivo
                                     End If
 
                                     dr2do("idmotor_2DO") = pr.IDMOTOR
                                     If pr.PARAMETROS.FLAG_LISTA_PRECIO_OFERTA = "L" Then
-                                        dr2do("proc_descuento_2DO") = vP2DO
-                                        dr2do("proc_descuento_2DO_Motor") = vP2DO
+                                        dr2do("proc_descuento_2DO") = porcentajeDescuentoSegundo
+                                        dr2do("proc_descuento_2DO_Motor") = porcentajeDescuentoSegundo
                                         ' With a list discount, for example, price 80 at 25
                                         ' leaves 60 to charge.
-                                        dr2do("descuento_2DO") = dr2do("precio_unitario") - (dr2do("precio_unitario") * (vP2DO / 100))
+                                        dr2do("descuento_2DO") = dr2do("precio_unitario") - (dr2do("precio_unitario") * (porcentajeDescuentoSegundo / 100))
 
                                     ElseIf pr.PARAMETROS.FLAG_LISTA_PRECIO_OFERTA = "O" Then
-                                        dr2do("proc_descuento_2DO") = vP2DO
-                                        dr2do("proc_descuento_2DO_Motor") = vP2DO
-                                        dr2do("descuento_2DO") = vProVDO2
+                                        dr2do("proc_descuento_2DO") = porcentajeDescuentoSegundo
+                                        dr2do("proc_descuento_2DO_Motor") = porcentajeDescuentoSegundo
+                                        dr2do("descuento_2DO") = precioOfertaSegundo
 
                                     ElseIf pr.PARAMETROS.FLAG_GRATIS = "S" Then
-                                        dr2do("proc_descuento_2DO") = vP2DO
-                                        dr2do("proc_descuento_2DO_Motor") = vP2DO
+                                        dr2do("proc_descuento_2DO") = porcentajeDescuentoSegundo
+                                        dr2do("proc_descuento_2DO_Motor") = porcentajeDescuentoSegundo
                                         dr2do("descuento_2DO") = dr("precio_unitario") * (dr2do("precio_unitario") / (dr("precio_unitario") + dr2do("precio_unitario")))
                                     End If
                                     dr2do("glosa_descuento_2DO") = pr.GLOSA & "-" & Consecutivo
