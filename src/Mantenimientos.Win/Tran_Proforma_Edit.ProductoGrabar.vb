@@ -172,15 +172,15 @@ Partial Public Class Tran_Proforma_Edit
         Dim Provs As New List(Of Compra_Proforma_BE.ProveedorBE)
         Dim prov As Compra_Proforma_BE.ProveedorBE
         For Each _rprov As DataRow In Me.TB_Prov.Rows
-            Dim xprov As New Compra_Proforma_BE.ProveedorBE
+            Dim proveedorGuardado As New Compra_Proforma_BE.ProveedorBE
             ' Obtener_Proveedores returns Nothing for a supplier not yet stored on this proforma.
             ' Such suppliers get fresh lines built from the item grid. Stored suppliers reload
             ' their saved lines, so prices already entered are kept.
-            xprov = Compra_Proforma_BL.Obtener_Proveedores(_Id_Registro, _rprov("idpersona"))
+            proveedorGuardado = Compra_Proforma_BL.Obtener_Proveedores(_Id_Registro, _rprov("idpersona"))
 
             Dim Dets_prov As New List(Of Compra_Proforma_BE.ProveedorBE.DetalleBE)
             Dim det_prov As Compra_Proforma_BE.ProveedorBE.DetalleBE
-            If IsNothing(xprov) Then
+            If IsNothing(proveedorGuardado) Then
                 _label = True
                 prov = New Compra_Proforma_BE.ProveedorBE
                 prov.IdPersona = _rprov("idpersona")
@@ -203,13 +203,13 @@ Partial Public Class Tran_Proforma_Edit
                 ' Provs and gets no lines.
                 If _Id_Registro = 0 Then Continue For
                 prov = New Compra_Proforma_BE.ProveedorBE
-                prov = xprov
+                prov = proveedorGuardado
                 Provs.Add(prov)
 
-                Dim xlist As New DataTable
+                Dim detallesGuardados As New DataTable
                 ' Quantities here come from the stored supplier lines, not from the item grid.
-                xlist = Compra_Proforma_BL.Listar_Todos_Proveedores_Detalles(_Id_Registro, _rprov("idpersona"), False)
-                For Each _row As DataRow In xlist.Rows
+                detallesGuardados = Compra_Proforma_BL.Listar_Todos_Proveedores_Detalles(_Id_Registro, _rprov("idpersona"), False)
+                For Each _row As DataRow In detallesGuardados.Rows
                     det_prov = New Compra_Proforma_BE.ProveedorBE.DetalleBE
                     det_prov.Codigo_Producto = _row("codigo_producto")
                     det_prov.Cantidad = Format(_row("cantidad"), "n4")
