@@ -41,19 +41,19 @@ Public Class Tran_Solicitud
     End Sub
     Public Sub Exportar()
         If XtraTabControl1.SelectedTabPage Is XtraTabPage1 Then
-            Dim FileExportPathx As String
+            Dim rutaArchivo As String
             ' GetTempFileName creates an empty temp file. Adding the suffix names a second file
             ' next to it, which Process.Start opens with the program associated with .xls.
-            FileExportPathx = My.Computer.FileSystem.GetTempFileName & "_Solicitudes_Pendientes.xls"
-            GridView1.ExportToXls(FileExportPathx)
+            rutaArchivo = My.Computer.FileSystem.GetTempFileName & "_Solicitudes_Pendientes.xls"
+            GridView1.ExportToXls(rutaArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
-            System.Diagnostics.Process.Start(FileExportPathx)
+            System.Diagnostics.Process.Start(rutaArchivo)
         ElseIf XtraTabControl1.SelectedTabPage Is XtraTabPage2 Then
-            Dim FileExportPathx As String
-            FileExportPathx = My.Computer.FileSystem.GetTempFileName & "_Solicitudes_Historicas.xls"
-            GridView2.ExportToXls(FileExportPathx)
+            Dim rutaArchivo As String
+            rutaArchivo = My.Computer.FileSystem.GetTempFileName & "_Solicitudes_Historicas.xls"
+            GridView2.ExportToXls(rutaArchivo)
             AlertControl1.Show(Me, "Exportar a Excel", "Archivo Excel creado en el directorio temporal de windows, elija guardar como para tenerlo en una ubicacion especifica", "OK", My.Resources.ok)
-            System.Diagnostics.Process.Start(FileExportPathx)
+            System.Diagnostics.Process.Start(rutaArchivo)
         End If
     End Sub
 
