@@ -93,8 +93,8 @@ Partial Public Class VentaRapidaRetail
         ' These flags are shared by all promotions and passes. Each attempt clears its flag before
         ' searching, so a result from one row never ends the search for the next.
         Dim ENCONTRADO As Boolean = False
-        Dim ENCONTRADO3 As Boolean = False
-        Dim ENCONTRADO4 As Boolean = False
+        Dim comboTresEncontrado As Boolean = False
+        Dim comboCuatroEncontrado As Boolean = False
 
         ' A combo needs at least two lines. With zero or one rows, no pricing happens and every
         ' glosa stays as it was.
@@ -119,16 +119,16 @@ Partial Public Class VentaRapidaRetail
                         If IIf(IsDBNull(FILA("glosa_descuento_2")), "", FILA("glosa_descuento_2")) = "" Then
                             Dim BuscarPro As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=2 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & FILA("CODIGO_PADRE") & "'")
 
-                            For Each filaNorRo As DataRow In BuscarPro
+                            For Each entradaCombo As DataRow In BuscarPro
                                 ' The counter restarts for each combo entry of FILA, so every
                                 ' entry is a fresh attempt. The next line always lifts it to 1 and
                                 ' seeds the sum with FILA's price.
                                 secuencia = 0
-                                If FILA("CODIGO_PADRE") = filaNorRo("CODIGO_PRODUCTO") Then
+                                If FILA("CODIGO_PADRE") = entradaCombo("CODIGO_PRODUCTO") Then
                                     secuencia = secuencia + 1
                                     If secuencia = 1 Then
                                         SUMATOTAL_PRO2 = 0
-                                        secuencia_pro2 = filaNorRo("SECUENCIA")
+                                        secuencia_pro2 = entradaCombo("SECUENCIA")
                                         SUMATOTAL_PRO2 = SUMATOTAL_PRO2 + FILA("precio_unitario")
                                         ENCONTRADO = False
                                     End If
@@ -144,16 +144,16 @@ Partial Public Class VentaRapidaRetail
                                             ' off the entry FILA already used. SECUENCIA and
                                             ' PRODUCTO are inserted unquoted, so both must be
                                             ' numeric.
-                                            Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=2 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "' and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & ")")
-                                            For Each filafil2 As DataRow In BuscarPro2
-                                                If fila2("CODIGO_PADRE") = filafil2("CODIGO_PRODUCTO") Then
+                                            Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=2 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "' and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & ")")
+                                            For Each entradaCombo2 As DataRow In BuscarPro2
+                                                If fila2("CODIGO_PADRE") = entradaCombo2("CODIGO_PRODUCTO") Then
                                                     secuencia = secuencia + 1
                                                     ' Reached on the first matching entry of the first
                                                     ' free partner.
                                                     If secuencia = 2 Then
                                                         SUMATOTAL_PRO2 = SUMATOTAL_PRO2 + fila2("precio_unitario")
 
-                                                        FILA("idmotor_2") = filafil2("IDMOTOR")
+                                                        FILA("idmotor_2") = entradaCombo2("IDMOTOR")
                                                         ' Each line's share of the offer is its unit price
                                                         ' over the pair's total, times PRECIO_OFERTA.
                                                         ' Example: prices 30 and 20 with PRECIO_OFERTA 40
@@ -163,11 +163,11 @@ Partial Public Class VentaRapidaRetail
                                                         ' same 20 for both lines. The amount is price minus
                                                         ' P_2, here 6 and 4. The percentage divides by
                                                         ' precio_unitario, so that price must not be zero.
-                                                        FILA("P_2") = (FILA("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA")
+                                                        FILA("P_2") = (FILA("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA")
                                                         'LINEA DE DESCUENTO PORCENTAJE
-                                                        FILA("proc_descuento_2") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
+                                                        FILA("proc_descuento_2") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
                                                         'LINEA DE DESCUENTO MONTO
-                                                        FILA("descuento_2") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA"))
+                                                        FILA("descuento_2") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA"))
 
                                                         ' Writing the glosa marks the line as used for size
                                                         ' 2. Every later size-2 check, in this promotion and
@@ -176,12 +176,12 @@ Partial Public Class VentaRapidaRetail
 
                                                         ' Same split for the partner: 16, 20 percent, amount
                                                         ' 4 in the example above.
-                                                        fila2("idmotor_2") = filafil2("IDMOTOR")
-                                                        fila2("P_2") = (fila2("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA")
+                                                        fila2("idmotor_2") = entradaCombo2("IDMOTOR")
+                                                        fila2("P_2") = (fila2("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA")
                                                         'LINEA DE DESCUENTO PORCENTAJE
-                                                        fila2("proc_descuento_2") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
+                                                        fila2("proc_descuento_2") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
                                                         'LINEA DE DESCUENTO MONTO
-                                                        fila2("descuento_2") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA"))
+                                                        fila2("descuento_2") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA"))
 
                                                         fila2("glosa_descuento_2") = PROMOCION.GLOSA
                                                         ' The counter and sum are cleared so nothing carries
@@ -234,13 +234,13 @@ Partial Public Class VentaRapidaRetail
                         If IIf(IsDBNull(FILA("glosa_descuento_2")), "", FILA("glosa_descuento_2")) = "" Then
 
                             Dim BuscarPro As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=2 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & FILA("CODIGO_PADRE") & "'")
-                            For Each filaNorRo As DataRow In BuscarPro
+                            For Each entradaCombo As DataRow In BuscarPro
                                 secuencia = 0
-                                If FILA("CODIGO_PADRE") = filaNorRo("CODIGO_PRODUCTO") Then
+                                If FILA("CODIGO_PADRE") = entradaCombo("CODIGO_PRODUCTO") Then
                                     secuencia = secuencia + 1
                                     If secuencia = 1 Then
                                         SUMATOTAL_PRO2 = 0
-                                        secuencia_pro2 = filaNorRo("SECUENCIA")
+                                        secuencia_pro2 = entradaCombo("SECUENCIA")
                                         SUMATOTAL_PRO2 = SUMATOTAL_PRO2 + FILA("precio_unitario")
                                     End If
 
@@ -255,30 +255,30 @@ Partial Public Class VentaRapidaRetail
                                             ' this CODIGO_PRODUCTO twice in the same SECUENCIA
                                             ' with different PRODUCTO values. If the product is
                                             ' listed only once, no partner is ever found here.
-                                            Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=2 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "'  and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & ")")
-                                            For Each filafil2 As DataRow In BuscarPro2
-                                                If fila2("CODIGO_PADRE") = filafil2("CODIGO_PRODUCTO") Then
+                                            Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=2 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "'  and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & ")")
+                                            For Each entradaCombo2 As DataRow In BuscarPro2
+                                                If fila2("CODIGO_PADRE") = entradaCombo2("CODIGO_PRODUCTO") Then
                                                     secuencia = secuencia + 1
                                                     If secuencia = 2 Then
                                                         SUMATOTAL_PRO2 = SUMATOTAL_PRO2 + fila2("precio_unitario")
 
-                                                        FILA("idmotor_2") = filafil2("IDMOTOR")
+                                                        FILA("idmotor_2") = entradaCombo2("IDMOTOR")
                                                         ' Same proration as in the first pass, using the
                                                         ' price sum of the two units.
-                                                        FILA("P_2") = (FILA("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA")
+                                                        FILA("P_2") = (FILA("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA")
                                                         'LINEA DE DESCUENTO PORCENTAJE
-                                                        FILA("proc_descuento_2") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
+                                                        FILA("proc_descuento_2") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
                                                         'LINEA DE DESCUENTO MONTO
-                                                        FILA("descuento_2") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA"))
+                                                        FILA("descuento_2") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA"))
 
                                                         FILA("glosa_descuento_2") = PROMOCION.GLOSA
 
-                                                        fila2("idmotor_2") = filafil2("IDMOTOR")
-                                                        fila2("P_2") = (fila2("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA")
+                                                        fila2("idmotor_2") = entradaCombo2("IDMOTOR")
+                                                        fila2("P_2") = (fila2("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA")
                                                         'LINEA DE DESCUENTO PORCENTAJE
-                                                        fila2("proc_descuento_2") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
+                                                        fila2("proc_descuento_2") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
                                                         'LINEA DE DESCUENTO MONTO
-                                                        fila2("descuento_2") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO2) * filafil2("PRECIO_OFERTA"))
+                                                        fila2("descuento_2") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO2) * entradaCombo2("PRECIO_OFERTA"))
 
                                                         fila2("glosa_descuento_2") = PROMOCION.GLOSA
                                                         secuencia = 0
@@ -329,15 +329,15 @@ Partial Public Class VentaRapidaRetail
                         If IIf(IsDBNull(FILA("glosa_descuento_3")), "", FILA("glosa_descuento_3")) = "" Then
 
                             Dim BuscarPro As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=3 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & FILA("CODIGO_PADRE") & "'")
-                            For Each filaNorRo As DataRow In BuscarPro
+                            For Each entradaCombo As DataRow In BuscarPro
                                 secuencia = 0
-                                If FILA("CODIGO_PADRE") = filaNorRo("CODIGO_PRODUCTO") Then
+                                If FILA("CODIGO_PADRE") = entradaCombo("CODIGO_PRODUCTO") Then
                                     secuencia = secuencia + 1
                                     If secuencia = 1 Then
                                         SUMATOTAL_PRO3 = 0
-                                        secuencia_pro3 = filaNorRo("SECUENCIA")
+                                        secuencia_pro3 = entradaCombo("SECUENCIA")
                                         SUMATOTAL_PRO3 = SUMATOTAL_PRO3 + FILA("precio_unitario")
-                                        ENCONTRADO3 = False
+                                        comboTresEncontrado = False
                                     End If
                                     ' A combo that mixes two units of one product with a different
                                     ' product is formed neither in this pass nor in the one at
@@ -349,15 +349,15 @@ Partial Public Class VentaRapidaRetail
                                             ' The second member must sit in the same SECUENCIA
                                             ' group as FILA's entry, on a different PRODUCTO
                                             ' entry.
-                                            Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=3 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "' and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & ")")
-                                            For Each filafil2 As DataRow In BuscarPro2
-                                                If fila2("CODIGO_PADRE") = filafil2("CODIGO_PRODUCTO") Then
+                                            Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=3 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "' and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & ")")
+                                            For Each entradaCombo2 As DataRow In BuscarPro2
+                                                If fila2("CODIGO_PADRE") = entradaCombo2("CODIGO_PRODUCTO") Then
                                                     secuencia = secuencia + 1
                                                     ' The second member's price joins the sum here. The
                                                     ' third member is then sought inside this same
                                                     ' iteration.
                                                     If secuencia = 2 Then
-                                                        secuencia_pro3 = filafil2("SECUENCIA")
+                                                        secuencia_pro3 = entradaCombo2("SECUENCIA")
                                                         SUMATOTAL_PRO3 = SUMATOTAL_PRO3 + fila2("precio_unitario")
                                                     End If
 
@@ -369,41 +369,41 @@ Partial Public Class VentaRapidaRetail
                                                             ' Both entries already used are excluded, so the
                                                             ' three lines fill three different entries of one
                                                             ' SECUENCIA group.
-                                                            Dim BuscarPro3 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=3 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila3("CODIGO_PADRE") & "' and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & "," & filafil2("PRODUCTO") & ")")
-                                                            For Each filafil3 As DataRow In BuscarPro3
-                                                                If fila3("CODIGO_PADRE") = filafil3("CODIGO_PRODUCTO") Then
+                                                            Dim BuscarPro3 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=3 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila3("CODIGO_PADRE") & "' and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & "," & entradaCombo2("PRODUCTO") & ")")
+                                                            For Each entradaCombo3 As DataRow In BuscarPro3
+                                                                If fila3("CODIGO_PADRE") = entradaCombo3("CODIGO_PRODUCTO") Then
                                                                     secuencia = secuencia + 1
                                                                     ' All three lines are written only when the third
                                                                     ' member matches. Until then, no row is changed.
                                                                     If secuencia = 3 Then
                                                                         SUMATOTAL_PRO3 = SUMATOTAL_PRO3 + fila3("precio_unitario")
 
-                                                                        FILA("idmotor_3") = filafil3("IDMOTOR")
+                                                                        FILA("idmotor_3") = entradaCombo3("IDMOTOR")
                                                                         ' Example: prices 10, 20 and 30 with offer 48 give a
                                                                         ' sum of 60. P_3 is 8, 16 and 24, totaling 48. Every
                                                                         ' line gets 20 percent off, with amounts 2, 4 and 6.
-                                                                        FILA("P_3") = (FILA("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")
+                                                                        FILA("P_3") = (FILA("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")
                                                                         'LINEA DE DESCUENTO PORCENTAJE
-                                                                        FILA("proc_descuento_3") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
+                                                                        FILA("proc_descuento_3") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
                                                                         'LINEA DE DESCUENTO MONTO
-                                                                        FILA("descuento_3") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA"))
+                                                                        FILA("descuento_3") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA"))
 
                                                                         FILA("glosa_descuento_3") = PROMOCION.GLOSA
 
-                                                                        fila2("idmotor_3") = filafil3("IDMOTOR")
-                                                                        fila2("P_3") = (fila2("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")
+                                                                        fila2("idmotor_3") = entradaCombo3("IDMOTOR")
+                                                                        fila2("P_3") = (fila2("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")
                                                                         'LINEA DE DESCUENTO PORCENTAJE
-                                                                        fila2("proc_descuento_3") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
+                                                                        fila2("proc_descuento_3") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
                                                                         'LINEA DE DESCUENTO MONTO
-                                                                        fila2("descuento_3") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA"))
+                                                                        fila2("descuento_3") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA"))
                                                                         fila2("glosa_descuento_3") = PROMOCION.GLOSA
 
-                                                                        fila3("idmotor_3") = filafil3("IDMOTOR")
-                                                                        fila3("P_3") = (fila3("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")
+                                                                        fila3("idmotor_3") = entradaCombo3("IDMOTOR")
+                                                                        fila3("P_3") = (fila3("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")
                                                                         'LINEA DE DESCUENTO PORCENTAJE
-                                                                        fila3("proc_descuento_3") = (1 - ((fila3("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")) / fila3("precio_unitario")) * 100 'PORCENTAJE
+                                                                        fila3("proc_descuento_3") = (1 - ((fila3("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")) / fila3("precio_unitario")) * 100 'PORCENTAJE
                                                                         'LINEA DE DESCUENTO MONTO
-                                                                        fila3("descuento_3") = fila3("precio_unitario") - ((fila3("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA"))
+                                                                        fila3("descuento_3") = fila3("precio_unitario") - ((fila3("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA"))
 
                                                                         fila3("glosa_descuento_3") = PROMOCION.GLOSA
                                                                         secuencia = 0
@@ -411,7 +411,7 @@ Partial Public Class VentaRapidaRetail
                                                                         ' Checked at 314, 320, 328 and 335 to unwind every
                                                                         ' loop back to FILA, so FILA joins one three-product
                                                                         ' combo.
-                                                                        ENCONTRADO3 = True
+                                                                        comboTresEncontrado = True
                                                                         If ADD_PRO3 = False Then
                                                                             ' "Combo 2" stands for the three-product combo.
                                                                             RadioGroupPromociones.Properties.Items.Add(New RadioGroupItem("Combo 2", "Combo 2"))
@@ -424,13 +424,13 @@ Partial Public Class VentaRapidaRetail
                                                                 Utilitarios.LiberarMemoria.Liberar()
                                                             Next
                                                         End If
-                                                        If ENCONTRADO3 Then
+                                                        If comboTresEncontrado Then
                                                             Exit For
                                                         End If
 
                                                         Utilitarios.LiberarMemoria.Liberar()
                                                     Next
-                                                    If ENCONTRADO3 Then
+                                                    If comboTresEncontrado Then
                                                         Exit For
                                                     End If
                                                 End If
@@ -438,14 +438,14 @@ Partial Public Class VentaRapidaRetail
                                                 Utilitarios.LiberarMemoria.Liberar()
                                             Next
                                         End If
-                                        If ENCONTRADO3 Then
+                                        If comboTresEncontrado Then
                                             Exit For
                                         End If
 
                                         Utilitarios.LiberarMemoria.Liberar()
                                     Next
                                 End If
-                                If ENCONTRADO3 Then
+                                If comboTresEncontrado Then
                                     Exit For
                                 End If
 
@@ -463,17 +463,17 @@ Partial Public Class VentaRapidaRetail
                     ' Only rows whose glosa_descuento_3 is an empty string are
                     ' selected, not DBNull ones. The snapshot is re-checked below.
                     For Each FILA As DataRow In TablaUnitariaCombo.Select("PRO3='SI' and glosa_descuento_3='' ")
-                        ENCONTRADO3 = False
+                        comboTresEncontrado = False
                         If IIf(IsDBNull(FILA("glosa_descuento_3")), "", FILA("glosa_descuento_3")) = "" Then
 
                             Dim BuscarPro As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=3 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & FILA("CODIGO_PADRE") & "'")
-                            For Each filaNorRo As DataRow In BuscarPro
+                            For Each entradaCombo As DataRow In BuscarPro
                                 secuencia = 0
-                                If FILA("CODIGO_PADRE") = filaNorRo("CODIGO_PRODUCTO") Then
+                                If FILA("CODIGO_PADRE") = entradaCombo("CODIGO_PRODUCTO") Then
                                     secuencia = secuencia + 1
                                     If secuencia = 1 Then
                                         SUMATOTAL_PRO3 = 0
-                                        secuencia_pro3 = filaNorRo("SECUENCIA")
+                                        secuencia_pro3 = entradaCombo("SECUENCIA")
                                         SUMATOTAL_PRO3 = SUMATOTAL_PRO3 + FILA("precio_unitario")
                                     End If
 
@@ -484,12 +484,12 @@ Partial Public Class VentaRapidaRetail
                                         ' The promotion must list this product at least three
                                         ' times in one SECUENCIA group with distinct PRODUCTO
                                         ' values for this pass to match.
-                                        Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=3 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "' and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & ")")
-                                        For Each filafil2 As DataRow In BuscarPro2
-                                            If fila2("CODIGO_PADRE") = filafil2("CODIGO_PRODUCTO") Then
+                                        Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=3 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "' and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & ")")
+                                        For Each entradaCombo2 As DataRow In BuscarPro2
+                                            If fila2("CODIGO_PADRE") = entradaCombo2("CODIGO_PRODUCTO") Then
                                                 secuencia = secuencia + 1
                                                 If secuencia = 2 Then
-                                                    secuencia_pro3 = filafil2("SECUENCIA")
+                                                    secuencia_pro3 = entradaCombo2("SECUENCIA")
                                                     SUMATOTAL_PRO3 = SUMATOTAL_PRO3 + fila2("precio_unitario")
                                                 End If
 
@@ -497,38 +497,38 @@ Partial Public Class VentaRapidaRetail
                                                 ' FILA and the second unit are excluded by row
                                                 ' secuencia, so the third unit is a different line.
                                                 For Each fila3 As DataRow In TablaUnitariaCombo.Select("PRO3='SI' and glosa_descuento_3 ='' AND CODIGO_PADRE='" & FILA("CODIGO_PADRE") & "' and secuencia not in (" & FILA("secuencia") & "," & fila2("secuencia") & " )")
-                                                    Dim BuscarPro3 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=3 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila3("CODIGO_PADRE") & "' and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & "," & filafil2("PRODUCTO") & ")")
-                                                    For Each filafil3 As DataRow In BuscarPro3
-                                                        If fila3("CODIGO_PADRE") = filafil3("CODIGO_PRODUCTO") Then
+                                                    Dim BuscarPro3 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=3 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila3("CODIGO_PADRE") & "' and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & "," & entradaCombo2("PRODUCTO") & ")")
+                                                    For Each entradaCombo3 As DataRow In BuscarPro3
+                                                        If fila3("CODIGO_PADRE") = entradaCombo3("CODIGO_PRODUCTO") Then
                                                             secuencia = secuencia + 1
                                                             If secuencia = 3 Then
                                                                 SUMATOTAL_PRO3 = SUMATOTAL_PRO3 + fila3("precio_unitario")
 
-                                                                FILA("idmotor_3") = filafil3("IDMOTOR")
+                                                                FILA("idmotor_3") = entradaCombo3("IDMOTOR")
                                                                 ' Same proration as at 276, using the price sum of
                                                                 ' the three units.
-                                                                FILA("P_3") = (FILA("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")
+                                                                FILA("P_3") = (FILA("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")
                                                                 'LINEA DE DESCUENTO PORCENTAJE
-                                                                FILA("proc_descuento_3") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
+                                                                FILA("proc_descuento_3") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
                                                                 'LINEA DE DESCUENTO MONTO
-                                                                FILA("descuento_3") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA"))
+                                                                FILA("descuento_3") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA"))
 
                                                                 FILA("glosa_descuento_3") = PROMOCION.GLOSA
 
-                                                                fila2("idmotor_3") = filafil3("IDMOTOR")
-                                                                fila2("P_3") = (fila2("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")
+                                                                fila2("idmotor_3") = entradaCombo3("IDMOTOR")
+                                                                fila2("P_3") = (fila2("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")
                                                                 'LINEA DE DESCUENTO PORCENTAJE
-                                                                fila2("proc_descuento_3") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
+                                                                fila2("proc_descuento_3") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
                                                                 'LINEA DE DESCUENTO MONTO
-                                                                fila2("descuento_3") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA"))
+                                                                fila2("descuento_3") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA"))
 
                                                                 fila2("glosa_descuento_3") = PROMOCION.GLOSA
 
-                                                                fila3("idmotor_3") = filafil3("IDMOTOR")
-                                                                fila3("P_3") = (fila3("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")
-                                                                fila3("proc_descuento_3") = (1 - ((fila3("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA")) / fila3("precio_unitario")) * 100 'PORCENTAJE
+                                                                fila3("idmotor_3") = entradaCombo3("IDMOTOR")
+                                                                fila3("P_3") = (fila3("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")
+                                                                fila3("proc_descuento_3") = (1 - ((fila3("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA")) / fila3("precio_unitario")) * 100 'PORCENTAJE
                                                                 'LINEA DE DESCUENTO MONTO
-                                                                fila3("descuento_3") = fila3("precio_unitario") - ((fila3("precio_unitario") / SUMATOTAL_PRO3) * filafil3("PRECIO_OFERTA"))
+                                                                fila3("descuento_3") = fila3("precio_unitario") - ((fila3("precio_unitario") / SUMATOTAL_PRO3) * entradaCombo3("PRECIO_OFERTA"))
 
                                                                 fila3("glosa_descuento_3") = PROMOCION.GLOSA
 
@@ -536,7 +536,7 @@ Partial Public Class VentaRapidaRetail
                                                                 SUMATOTAL_PRO3 = 0
                                                                 ' Unwinds every loop back to FILA through the checks
                                                                 ' that follow.
-                                                                ENCONTRADO3 = True
+                                                                comboTresEncontrado = True
                                                                 If ADD_PRO3 = False Then
                                                                     ' "Combo 2" stands for the three-product combo.
                                                                     RadioGroupPromociones.Properties.Items.Add(New RadioGroupItem("Combo 2", "Combo 2"))
@@ -548,26 +548,26 @@ Partial Public Class VentaRapidaRetail
                                                         End If
                                                         Utilitarios.LiberarMemoria.Liberar()
                                                     Next
-                                                    If ENCONTRADO3 Then
+                                                    If comboTresEncontrado Then
                                                         Exit For
                                                     End If
 
                                                     Utilitarios.LiberarMemoria.Liberar()
                                                 Next
-                                                If ENCONTRADO3 Then
+                                                If comboTresEncontrado Then
                                                     Exit For
                                                 End If
                                             End If
 
                                             Utilitarios.LiberarMemoria.Liberar()
                                         Next
-                                        If ENCONTRADO3 Then
+                                        If comboTresEncontrado Then
                                             Exit For
                                         End If
 
                                         Utilitarios.LiberarMemoria.Liberar()
                                     Next
-                                    If ENCONTRADO3 Then
+                                    If comboTresEncontrado Then
                                         Exit For
                                     End If
                                 End If
@@ -588,15 +588,15 @@ Partial Public Class VentaRapidaRetail
                         If IIf(IsDBNull(FILA("glosa_descuento_4")), "", FILA("glosa_descuento_4")) = "" Then
                             Dim BuscarPro As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & FILA("CODIGO_PADRE") & "'")
 
-                            For Each filaNorRo As DataRow In BuscarPro
+                            For Each entradaCombo As DataRow In BuscarPro
                                 secuencia = 0
-                                If FILA("CODIGO_PADRE") = filaNorRo("CODIGO_PRODUCTO") Then
+                                If FILA("CODIGO_PADRE") = entradaCombo("CODIGO_PRODUCTO") Then
                                     secuencia = secuencia + 1
                                     If secuencia = 1 Then
                                         SUMATOTAL_PRO4 = 0
-                                        secuencia_pro4 = filaNorRo("SECUENCIA")
+                                        secuencia_pro4 = entradaCombo("SECUENCIA")
                                         SUMATOTAL_PRO4 = SUMATOTAL_PRO4 + FILA("precio_unitario")
-                                        ENCONTRADO4 = False
+                                        comboCuatroEncontrado = False
                                     End If
 
                                     For Each fila2 As DataRow In TablaUnitariaCombo.Select("PRO4='SI' AND CODIGO_PADRE not in ('" & FILA("CODIGO_PADRE") & "')")
@@ -604,9 +604,9 @@ Partial Public Class VentaRapidaRetail
 
                                             ' The second member must be in the same SECUENCIA
                                             ' group, on an unused PRODUCTO entry.
-                                            Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "' and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & ")")
-                                            For Each filafil2 As DataRow In BuscarPro2
-                                                If fila2("CODIGO_PADRE") = filafil2("CODIGO_PRODUCTO") Then
+                                            Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "' and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & ")")
+                                            For Each entradaCombo2 As DataRow In BuscarPro2
+                                                If fila2("CODIGO_PADRE") = entradaCombo2("CODIGO_PRODUCTO") Then
                                                     secuencia = secuencia + 1
                                                     If secuencia = 2 Then
                                                         secuencia_pro4 = fila2("SECUENCIA")
@@ -618,9 +618,9 @@ Partial Public Class VentaRapidaRetail
                                                         If IIf(IsDBNull(fila3("glosa_descuento_4")), "", fila3("glosa_descuento_4")) = "" Then
 
                                                             ' The two entries already used are excluded.
-                                                            Dim BuscarPro3 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila3("CODIGO_PADRE") & "' and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & "," & filafil2("PRODUCTO") & ")")
-                                                            For Each filafil3 As DataRow In BuscarPro3
-                                                                If fila3("CODIGO_PADRE") = filafil3("CODIGO_PRODUCTO") Then
+                                                            Dim BuscarPro3 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila3("CODIGO_PADRE") & "' and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & "," & entradaCombo2("PRODUCTO") & ")")
+                                                            For Each entradaCombo3 As DataRow In BuscarPro3
+                                                                If fila3("CODIGO_PADRE") = entradaCombo3("CODIGO_PRODUCTO") Then
                                                                     secuencia = secuencia + 1
                                                                     If secuencia = 3 Then
                                                                         secuencia_pro4 = fila3("SECUENCIA")
@@ -635,50 +635,50 @@ Partial Public Class VentaRapidaRetail
 
                                                                             ' All three used entries are excluded, so the four
                                                                             ' lines fill four different entries of one group.
-                                                                            Dim BuscarPro4 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila4("CODIGO_PADRE") & "' and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & "," & filafil2("PRODUCTO") & "," & filafil3("PRODUCTO") & ")")
-                                                                            For Each filafil4 As DataRow In BuscarPro4
+                                                                            Dim BuscarPro4 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila4("CODIGO_PADRE") & "' and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & "," & entradaCombo2("PRODUCTO") & "," & entradaCombo3("PRODUCTO") & ")")
+                                                                            For Each entradaCombo4 As DataRow In BuscarPro4
 
-                                                                                If fila4("CODIGO_PADRE") = filafil4("CODIGO_PRODUCTO") Then
+                                                                                If fila4("CODIGO_PADRE") = entradaCombo4("CODIGO_PRODUCTO") Then
                                                                                     secuencia = secuencia + 1
                                                                                     ' Nothing is written until all four members match.
                                                                                     If secuencia = 4 Then
                                                                                         SUMATOTAL_PRO4 = SUMATOTAL_PRO4 + fila4("precio_unitario")
                                                                                         'MOSTRAR EN EL GRID EL DETALLE
-                                                                                        FILA("idmotor_4") = filafil4("IDMOTOR")
+                                                                                        FILA("idmotor_4") = entradaCombo4("IDMOTOR")
                                                                                         ' Example: prices 10, 10, 20 and 40 with offer 60
                                                                                         ' give a sum of 80. P_4 is 7.5, 7.5, 15 and 30,
                                                                                         ' totaling 60. Every line gets 25 percent off, with
                                                                                         ' amounts 2.5, 2.5, 5 and 10.
-                                                                                        FILA("P_4") = (FILA("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")
+                                                                                        FILA("P_4") = (FILA("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")
                                                                                         'LINEA DE DESCUENTO PORCENTAJE
-                                                                                        FILA("proc_descuento_4") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
+                                                                                        FILA("proc_descuento_4") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
                                                                                         'LINEA DE DESCUENTO MONTO
-                                                                                        FILA("descuento_4") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA"))
+                                                                                        FILA("descuento_4") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA"))
 
                                                                                         FILA("glosa_descuento_4") = PROMOCION.GLOSA
 
-                                                                                        fila2("idmotor_4") = filafil4("IDMOTOR")
-                                                                                        fila2("P_4") = (fila2("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")
+                                                                                        fila2("idmotor_4") = entradaCombo4("IDMOTOR")
+                                                                                        fila2("P_4") = (fila2("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")
                                                                                         'LINEA DE DESCUENTO PORCENTAJE
-                                                                                        fila2("proc_descuento_4") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
+                                                                                        fila2("proc_descuento_4") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
                                                                                         'LINEA DE DESCUENTO MONTO
-                                                                                        fila2("descuento_4") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA"))
+                                                                                        fila2("descuento_4") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA"))
                                                                                         fila2("glosa_descuento_4") = PROMOCION.GLOSA
 
-                                                                                        fila3("idmotor_4") = filafil4("IDMOTOR")
-                                                                                        fila3("P_4") = (fila3("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")
+                                                                                        fila3("idmotor_4") = entradaCombo4("IDMOTOR")
+                                                                                        fila3("P_4") = (fila3("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")
                                                                                         'LINEA DE DESCUENTO PORCENTAJE
-                                                                                        fila3("proc_descuento_4") = (1 - ((fila3("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")) / fila3("precio_unitario")) * 100 'PORCENTAJE
+                                                                                        fila3("proc_descuento_4") = (1 - ((fila3("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")) / fila3("precio_unitario")) * 100 'PORCENTAJE
                                                                                         'LINEA DE DESCUENTO MONTO
-                                                                                        fila3("descuento_4") = fila3("precio_unitario") - ((fila3("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA"))
+                                                                                        fila3("descuento_4") = fila3("precio_unitario") - ((fila3("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA"))
                                                                                         fila3("glosa_descuento_4") = PROMOCION.GLOSA
 
-                                                                                        fila4("idmotor_4") = filafil4("IDMOTOR")
-                                                                                        fila4("P_4") = (fila4("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")
+                                                                                        fila4("idmotor_4") = entradaCombo4("IDMOTOR")
+                                                                                        fila4("P_4") = (fila4("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")
                                                                                         'LINEA DE DESCUENTO PORCENTAJE
-                                                                                        fila4("proc_descuento_4") = (1 - ((fila4("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")) / fila4("precio_unitario")) * 100 'PORCENTAJE
+                                                                                        fila4("proc_descuento_4") = (1 - ((fila4("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")) / fila4("precio_unitario")) * 100 'PORCENTAJE
                                                                                         'LINEA DE DESCUENTO MONTO
-                                                                                        fila4("descuento_4") = fila4("precio_unitario") - ((fila4("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA"))
+                                                                                        fila4("descuento_4") = fila4("precio_unitario") - ((fila4("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA"))
                                                                                         fila4("glosa_descuento_4") = PROMOCION.GLOSA
 
 
@@ -686,7 +686,7 @@ Partial Public Class VentaRapidaRetail
                                                                                         SUMATOTAL_PRO4 = 0
                                                                                         ' Unwinds every loop back to FILA, so FILA joins one
                                                                                         ' four-product combo.
-                                                                                        ENCONTRADO4 = True
+                                                                                        comboCuatroEncontrado = True
                                                                                         If ADD_PRO4 = False Then
                                                                                             ' "Combo 3" stands for the four-product combo.
                                                                                             RadioGroupPromociones.Properties.Items.Add(New RadioGroupItem("Combo 3", "Combo 3"))
@@ -699,13 +699,13 @@ Partial Public Class VentaRapidaRetail
                                                                                 Utilitarios.LiberarMemoria.Liberar()
                                                                             Next
                                                                         End If
-                                                                        If ENCONTRADO4 Then
+                                                                        If comboCuatroEncontrado Then
                                                                             Exit For
                                                                         End If
 
                                                                         Utilitarios.LiberarMemoria.Liberar()
                                                                     Next
-                                                                    If ENCONTRADO4 Then
+                                                                    If comboCuatroEncontrado Then
                                                                         Exit For
                                                                     End If
                                                                 End If
@@ -713,13 +713,13 @@ Partial Public Class VentaRapidaRetail
                                                                 Utilitarios.LiberarMemoria.Liberar()
                                                             Next
                                                         End If
-                                                        If ENCONTRADO4 Then
+                                                        If comboCuatroEncontrado Then
                                                             Exit For
                                                         End If
 
                                                         Utilitarios.LiberarMemoria.Liberar()
                                                     Next
-                                                    If ENCONTRADO4 Then
+                                                    If comboCuatroEncontrado Then
                                                         Exit For
                                                     End If
                                                 End If
@@ -727,7 +727,7 @@ Partial Public Class VentaRapidaRetail
                                                 Utilitarios.LiberarMemoria.Liberar()
                                             Next
                                         End If
-                                        If ENCONTRADO4 Then
+                                        If comboCuatroEncontrado Then
                                             Exit For
                                         End If
 
@@ -735,7 +735,7 @@ Partial Public Class VentaRapidaRetail
                                     Next
 
                                 End If
-                                If ENCONTRADO4 Then
+                                If comboCuatroEncontrado Then
                                     Exit For
                                 End If
 
@@ -752,41 +752,41 @@ Partial Public Class VentaRapidaRetail
                     ' Only rows whose glosa_descuento_4 is an empty string are selected, not
                     ' DBNull ones.
                     For Each FILA As DataRow In TablaUnitariaCombo.Select("PRO4='SI' and glosa_descuento_4 ='' ")
-                        ENCONTRADO4 = False
+                        comboCuatroEncontrado = False
                         If IIf(IsDBNull(FILA("glosa_descuento_4")), "", FILA("glosa_descuento_4")) = "" Then
 
                             Dim BuscarPro As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & FILA("CODIGO_PADRE") & "'")
 
-                            For Each filaNorRo As DataRow In BuscarPro
+                            For Each entradaCombo As DataRow In BuscarPro
                                 secuencia = 0
-                                If FILA("CODIGO_PADRE") = filaNorRo("CODIGO_PRODUCTO") Then
+                                If FILA("CODIGO_PADRE") = entradaCombo("CODIGO_PRODUCTO") Then
                                     secuencia = secuencia + 1
                                     If secuencia = 1 Then
                                         SUMATOTAL_PRO4 = 0
-                                        secuencia_pro4 = filaNorRo("SECUENCIA")
+                                        secuencia_pro4 = entradaCombo("SECUENCIA")
                                         SUMATOTAL_PRO4 = SUMATOTAL_PRO4 + FILA("precio_unitario")
                                     End If
 
                                     ' FILA is excluded by row secuencia, and the rest are limited
                                     ' to units of the same product that are still free.
                                     For Each fila2 As DataRow In TablaUnitariaCombo.Select("PRO4='SI' and glosa_descuento_4 ='' AND CODIGO_PADRE='" & FILA("CODIGO_PADRE") & "' and secuencia not in (" & FILA("secuencia") & ")")
-                                        Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "' and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & ")")
-                                        For Each filafil2 As DataRow In BuscarPro2
-                                            If fila2("CODIGO_PADRE") = filafil2("CODIGO_PRODUCTO") Then
+                                        Dim BuscarPro2 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila2("CODIGO_PADRE") & "' and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & ")")
+                                        For Each entradaCombo2 As DataRow In BuscarPro2
+                                            If fila2("CODIGO_PADRE") = entradaCombo2("CODIGO_PRODUCTO") Then
                                                 secuencia = secuencia + 1
                                                 If secuencia = 2 Then
-                                                    secuencia_pro4 = filafil2("SECUENCIA")
+                                                    secuencia_pro4 = entradaCombo2("SECUENCIA")
                                                     SUMATOTAL_PRO4 = SUMATOTAL_PRO4 + fila2("precio_unitario")
                                                 End If
 
 
                                                 For Each fila3 As DataRow In TablaUnitariaCombo.Select("PRO4='SI' and glosa_descuento_4 ='' AND CODIGO_PADRE='" & FILA("CODIGO_PADRE") & "' and secuencia not in (" & FILA("secuencia") & "," & fila2("secuencia") & ")")
-                                                    Dim BuscarPro3 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila3("CODIGO_PADRE") & "' and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & "," & filafil2("PRODUCTO") & ")")
-                                                    For Each filafil3 As DataRow In BuscarPro3
-                                                        If fila3("CODIGO_PADRE") = filafil3("CODIGO_PRODUCTO") Then
+                                                    Dim BuscarPro3 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila3("CODIGO_PADRE") & "' and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & "," & entradaCombo2("PRODUCTO") & ")")
+                                                    For Each entradaCombo3 As DataRow In BuscarPro3
+                                                        If fila3("CODIGO_PADRE") = entradaCombo3("CODIGO_PRODUCTO") Then
                                                             secuencia = secuencia + 1
                                                             If secuencia = 3 Then
-                                                                secuencia_pro4 = filafil3("SECUENCIA")
+                                                                secuencia_pro4 = entradaCombo3("SECUENCIA")
                                                                 SUMATOTAL_PRO4 = SUMATOTAL_PRO4 + fila3("precio_unitario")
                                                             End If
 
@@ -797,52 +797,52 @@ Partial Public Class VentaRapidaRetail
                                                             For Each fila4 As DataRow In TablaUnitariaCombo.Select("PRO4='SI' and glosa_descuento_4 ='' AND CODIGO_PADRE='" & FILA("CODIGO_PADRE") & "' and secuencia not in (" & FILA("secuencia") & "," & fila2("secuencia") & "," & fila3("secuencia") & " )")
                                                                 ' The product must be listed four times in one
                                                                 ' SECUENCIA group with distinct PRODUCTO values.
-                                                                Dim BuscarPro4 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila4("CODIGO_PADRE") & "' and SECUENCIA=" & filaNorRo("SECUENCIA") & "  and PRODUCTO NOT IN (" & filaNorRo("PRODUCTO") & "," & filafil2("PRODUCTO") & "," & filafil3("PRODUCTO") & ")")
+                                                                Dim BuscarPro4 As DataRow() = PromocionesActivas_promComboTable.Select("CANTIDAD_PRODUCTOS=4 and IDMOTOR=" & PROMOCION.IDMOTOR & " AND CODIGO_PRODUCTO='" & fila4("CODIGO_PADRE") & "' and SECUENCIA=" & entradaCombo("SECUENCIA") & "  and PRODUCTO NOT IN (" & entradaCombo("PRODUCTO") & "," & entradaCombo2("PRODUCTO") & "," & entradaCombo3("PRODUCTO") & ")")
 
-                                                                For Each filafil4 As DataRow In BuscarPro4
-                                                                    If fila4("CODIGO_PADRE") = filafil4("CODIGO_PRODUCTO") Then
+                                                                For Each entradaCombo4 As DataRow In BuscarPro4
+                                                                    If fila4("CODIGO_PADRE") = entradaCombo4("CODIGO_PRODUCTO") Then
                                                                         secuencia = secuencia + 1
                                                                         If secuencia = 4 Then
                                                                             SUMATOTAL_PRO4 = SUMATOTAL_PRO4 + fila4("precio_unitario")
 
-                                                                            FILA("idmotor_4") = filafil4("IDMOTOR")
+                                                                            FILA("idmotor_4") = entradaCombo4("IDMOTOR")
                                                                             ' Same proration as at 508, using the price sum of
                                                                             ' the four units.
-                                                                            FILA("P_4") = (FILA("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")
+                                                                            FILA("P_4") = (FILA("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")
                                                                             'LINEA DE DESCUENTO PORCENTAJE
-                                                                            FILA("proc_descuento_4") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
+                                                                            FILA("proc_descuento_4") = (1 - ((FILA("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")) / FILA("precio_unitario")) * 100 'PORCENTAJE
                                                                             'LINEA DE DESCUENTO MONTO
-                                                                            FILA("descuento_4") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA"))
+                                                                            FILA("descuento_4") = FILA("precio_unitario") - ((FILA("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA"))
 
                                                                             FILA("glosa_descuento_4") = PROMOCION.GLOSA
 
-                                                                            fila2("idmotor_4") = filafil4("IDMOTOR")
-                                                                            fila2("P_4") = (fila2("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")
+                                                                            fila2("idmotor_4") = entradaCombo4("IDMOTOR")
+                                                                            fila2("P_4") = (fila2("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")
                                                                             'LINEA DE DESCUENTO PORCENTAJE
-                                                                            fila2("proc_descuento_4") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
+                                                                            fila2("proc_descuento_4") = (1 - ((fila2("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")) / fila2("precio_unitario")) * 100 'PORCENTAJE
                                                                             'LINEA DE DESCUENTO MONTO
-                                                                            fila2("descuento_4") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA"))
+                                                                            fila2("descuento_4") = fila2("precio_unitario") - ((fila2("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA"))
                                                                             fila2("glosa_descuento_4") = PROMOCION.GLOSA
 
-                                                                            fila3("idmotor_4") = filafil4("IDMOTOR")
-                                                                            fila3("P_4") = (fila3("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")
+                                                                            fila3("idmotor_4") = entradaCombo4("IDMOTOR")
+                                                                            fila3("P_4") = (fila3("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")
                                                                             'LINEA DE DESCUENTO PORCENTAJE
-                                                                            fila3("proc_descuento_4") = (1 - ((fila3("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")) / fila3("precio_unitario")) * 100 'PORCENTAJE
+                                                                            fila3("proc_descuento_4") = (1 - ((fila3("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")) / fila3("precio_unitario")) * 100 'PORCENTAJE
                                                                             'LINEA DE DESCUENTO MONTO
-                                                                            fila3("descuento_4") = fila3("precio_unitario") - ((fila3("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA"))
+                                                                            fila3("descuento_4") = fila3("precio_unitario") - ((fila3("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA"))
                                                                             fila3("glosa_descuento_4") = PROMOCION.GLOSA
 
-                                                                            fila4("idmotor_4") = filafil4("IDMOTOR")
-                                                                            fila4("P_4") = (fila4("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")
+                                                                            fila4("idmotor_4") = entradaCombo4("IDMOTOR")
+                                                                            fila4("P_4") = (fila4("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")
                                                                             'LINEA DE DESCUENTO PORCENTAJE
-                                                                            fila4("proc_descuento_4") = (1 - ((fila4("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA")) / fila4("precio_unitario")) * 100 'PORCENTAJE
+                                                                            fila4("proc_descuento_4") = (1 - ((fila4("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA")) / fila4("precio_unitario")) * 100 'PORCENTAJE
                                                                             'LINEA DE DESCUENTO MONTO
-                                                                            fila4("descuento_4") = fila4("precio_unitario") - ((fila4("precio_unitario") / SUMATOTAL_PRO4) * filafil4("PRECIO_OFERTA"))
+                                                                            fila4("descuento_4") = fila4("precio_unitario") - ((fila4("precio_unitario") / SUMATOTAL_PRO4) * entradaCombo4("PRECIO_OFERTA"))
                                                                             fila4("glosa_descuento_4") = PROMOCION.GLOSA
 
                                                                             secuencia = 0
                                                                             SUMATOTAL_PRO4 = 0
-                                                                            ENCONTRADO4 = True
+                                                                            comboCuatroEncontrado = True
                                                                             If ADD_PRO4 = False Then
                                                                                 ' "Combo 3" stands for the four-product combo.
                                                                                 RadioGroupPromociones.Properties.Items.Add(New RadioGroupItem("Combo 3", "Combo 3"))
@@ -854,39 +854,39 @@ Partial Public Class VentaRapidaRetail
                                                                     End If
                                                                     Utilitarios.LiberarMemoria.Liberar()
                                                                 Next
-                                                                If ENCONTRADO4 Then
+                                                                If comboCuatroEncontrado Then
                                                                     Exit For
                                                                 End If
 
                                                                 Utilitarios.LiberarMemoria.Liberar()
                                                             Next
-                                                            If ENCONTRADO4 Then
+                                                            If comboCuatroEncontrado Then
                                                                 Exit For
                                                             End If
                                                         End If
 
                                                         Utilitarios.LiberarMemoria.Liberar()
                                                     Next
-                                                    If ENCONTRADO4 Then
+                                                    If comboCuatroEncontrado Then
                                                         Exit For
                                                     End If
 
                                                     Utilitarios.LiberarMemoria.Liberar()
                                                 Next
-                                                If ENCONTRADO4 Then
+                                                If comboCuatroEncontrado Then
                                                     Exit For
                                                 End If
                                             End If
 
                                             Utilitarios.LiberarMemoria.Liberar()
                                         Next
-                                        If ENCONTRADO4 Then
+                                        If comboCuatroEncontrado Then
                                             Exit For
                                         End If
 
                                         Utilitarios.LiberarMemoria.Liberar()
                                     Next
-                                    If ENCONTRADO4 Then
+                                    If comboCuatroEncontrado Then
                                         Exit For
                                     End If
                                 End If
