@@ -329,7 +329,6 @@ Partial Public Class Tran_Orden_Compra_Edit
                     End If
                 End If
             Else
-                Dim ooe As New Estado_BE
                 For Each fila As DataRow In General.TB_Estados.Select("codigo_estado='" & estado & "'")
                     estado_item = fila.Item("estado")
                 Next
