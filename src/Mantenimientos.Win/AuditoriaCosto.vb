@@ -679,12 +679,12 @@ Public Class AuditoriaCosto
         Try
 
 
-            Dim sErrorTime, sDay, sMonth, sYear, sHour, sMinute, sSecond, sErrorDate, sFullLog As String
-            sDay = DateTime.Now.Year.ToString
+            Dim sErrorTime, anio, sMonth, dia, sHour, sMinute, sSecond, sErrorDate, sFullLog As String
+            anio = DateTime.Now.Year.ToString
             sMonth = DateTime.Now.Month.ToString
-            sYear = DateTime.Now.Day.ToString
+            dia = DateTime.Now.Day.ToString
 
-            sErrorDate = sDay & sMonth & sYear
+            sErrorDate = anio & sMonth & dia
             sErrorTime = "" & DateTime.Now.ToShortDateString & " " & DateTime.Now.ToLongTimeString & " ==> "
 
             Dim sw As New StreamWriter(path, True)
