@@ -13,22 +13,22 @@ Partial Public Class AnalisisCompra
     ''' </summary>
     Sub GuardaPlantilla()
         Dim BeP As New TelviZo.BusinessEntities.PlantillaERP_BE
-        Dim Err As String
+        Dim rutaXml As String
         Dim Tmp As String = Nothing
         Dim Rpta As Boolean
         Try
             BeP.IDPlantilla = 0
             BeP.IDTipo = 5000
-            Dim vae As New PlantillaXML_Edit
-            vae.BEPlantillaXML = BeP
-            Rpta = vae.ShowDialog = Windows.Forms.DialogResult.OK
+            Dim dialogo As New PlantillaXML_Edit
+            dialogo.BEPlantillaXML = BeP
+            Rpta = dialogo.ShowDialog = Windows.Forms.DialogResult.OK
             If Rpta Then
                 ' The layout is written to a temp path and read back as text, because the business
                 ' entity stores the XML as a string in Archivo.
                 Tmp = My.Computer.FileSystem.GetTempFileName()
-                Err = Tmp + ".xml"
-                Me.PivotGridControl1.SaveLayoutToXml(Err)
-                BeP.Archivo = IO.File.ReadAllText(Err)
+                rutaXml = Tmp + ".xml"
+                Me.PivotGridControl1.SaveLayoutToXml(rutaXml)
+                BeP.Archivo = IO.File.ReadAllText(rutaXml)
                 Rpta = BLPlantillas.Agregar(BeP)
                 If Rpta Then
                     Me.AlertControl1.Show(Me, "Grabado", "Se Grabo la Vista Actual", My.Resources.ok)
