@@ -11,10 +11,10 @@ Partial Public Class ConsignacionEdit
     Inherits DevExpress.XtraEditors.XtraForm
 
     Sub Imprimir()
-        Dim rks As Boolean
+        Dim existeRegistro As Boolean
         Try
-            rks = If(_Id_Registro > 0, True, False)
-            If rks Then
+            existeRegistro = If(_Id_Registro > 0, True, False)
+            If existeRegistro Then
                 Dim TB As DataSet = New DataSet
                 Dim item As Integer = 0
                 Dim Neg_Producto As Producto_BE = New Producto_BE
