@@ -162,11 +162,11 @@ Partial Public Class FacturarGuiasMasiva
             ' The ids are joined with commas and the trailing comma is cut off. With a single id
             ' the list is just that id.
             If lstDocumento.Count > 1 Then
-                Dim lis As String = ""
+                Dim listaIds As String = ""
                 For Each idDoc As Integer In lstDocumento
-                    lis = lis & idDoc.ToString & ","
+                    listaIds = listaIds & idDoc.ToString & ","
                 Next
-                where = where & " AND a.idtransaccion in(" & lis.Substring(0, lis.Length - 1) & ") "
+                where = where & " AND a.idtransaccion in(" & listaIds.Substring(0, listaIds.Length - 1) & ") "
             Else
                 For Each idDoc As Integer In lstDocumento
                     where = where & " AND a.idtransaccion in(" & idDoc.ToString & ") "
@@ -309,11 +309,11 @@ Partial Public Class FacturarGuiasMasiva
             ' With an empty lstDocumento no id filter is added, so every document in the date
             ' range that passes the other filters is listed.
             If lstDocumento.Count > 1 Then
-                Dim lis As String = ""
+                Dim listaIds As String = ""
                 For Each idDoc As Integer In lstDocumento
-                    lis = lis & idDoc.ToString & ","
+                    listaIds = listaIds & idDoc.ToString & ","
                 Next
-                where = where & " AND a.idtransaccion in(" & lis.Substring(0, lis.Length - 1) & ") "
+                where = where & " AND a.idtransaccion in(" & listaIds.Substring(0, listaIds.Length - 1) & ") "
             Else
                 For Each idDoc As Integer In lstDocumento
                     where = where & " AND a.idtransaccion in(" & idDoc.ToString & ") "
@@ -353,11 +353,11 @@ Partial Public Class FacturarGuiasMasiva
             If lstDocumentoCred.Count = 1 Then
                 where = "AND a.idcredito = " & lstDocumentoCred(0).ToString & " "
             Else
-                Dim lis As String = ""
+                Dim listaIds As String = ""
                 For Each idDoc As Integer In lstDocumentoCred
-                    lis = lis & idDoc.ToString & ","
+                    listaIds = listaIds & idDoc.ToString & ","
                 Next
-                where = " AND a.idcredito in(" & lis.Substring(0, lis.Length - 1) & ") "
+                where = " AND a.idcredito in(" & listaIds.Substring(0, listaIds.Length - 1) & ") "
             End If
 
             TB_CredLst = Credito_BL.Listar_Todos_Cabecera_CRED(fechaIni, fechaFin, where)
