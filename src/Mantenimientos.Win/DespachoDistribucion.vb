@@ -201,14 +201,14 @@ Public Class DespachoDistribucion
         Dim tmp2 As New DataTable
         Dim tmp3 As New DataTable
         Dim tmp4 As New DataTable
-        Dim tmp5 As New DataTable
+        Dim tablaStockTelas As New DataTable
         tmp1 = ConsultasStock_BL.StockFecha_Light("116,196", fechaFinRecorte)
         tmp2 = ConsultasStock_BL.StockFecha_Light("39, 234", fechaFinRecorte)
         tmp3 = ConsultasStock_BL.StockFecha_Light("137,237", fechaFinRecorte)
         tmp4 = ConsultasStock_BL.StockFecha_Light("44,40", fechaFinRecorte)
-        tmp5 = ConsultasStock_BL.StockFecha_Light("19,208,343", fechaFinRecorte)
+        tablaStockTelas = ConsultasStock_BL.StockFecha_Light("19,208,343", fechaFinRecorte)
 
-        Dim sum1, sum2, sum3, sum4, sum8 As Decimal
+        Dim sum1, sum2, sum3, sum4, stockTelas As Decimal
         ' Compute over an empty table returns DBNull, which is replaced by 0. IIf evaluates both
         ' branches, so the sum is computed twice.
         sum1 = CDec(IIf(IsDBNull(tmp1.Compute("sum(stock_final)", "")), 0, tmp1.Compute("sum(stock_final)", "")))
@@ -219,11 +219,11 @@ Public Class DespachoDistribucion
         ' Row 5 adds the four stock lists taken at the end date. For example, 10 + 20 + 5 + 0
         ' gives 35.
         Dim suma As Decimal = sum1 + sum3 + sum2 + sum4
-        sum8 = CDec(IIf(IsDBNull(tmp5.Compute("sum(stock_final)", "")), 0, tmp5.Compute("sum(stock_final)", "")))
+        stockTelas = CDec(IIf(IsDBNull(tablaStockTelas.Compute("sum(stock_final)", "")), 0, tablaStockTelas.Compute("sum(stock_final)", "")))
 
         ' Rows 9, 13, 17 and 19 are never set here, so they stay blank.
         GridView1.SetRowCellValue(5, GetMes(fechaInicioRecorte.Month), suma)
-        GridView1.SetRowCellValue(6, GetMes(fechaInicioRecorte.Month), sum8)
+        GridView1.SetRowCellValue(6, GetMes(fechaInicioRecorte.Month), stockTelas)
         GridView1.SetRowCellValue(7, GetMes(fechaInicioRecorte.Month), BL.Llenar8(fechaInicioRecorte, fechaFinRecorte))
         GridView1.SetRowCellValue(8, GetMes(fechaInicioRecorte.Month), BL.Llenar9(fechaInicioRecorte, fechaFinRecorte))
 
