@@ -69,7 +69,7 @@ Partial Public Class Tran_Documento_Recepcion_Honorario_Edit
 
                 Dim xglosa As String = ""
 
-                Dim c0 As Integer = periodo.Anio_Contable
+                Dim anioContable As Integer = periodo.Anio_Contable
                 Dim mes0 As Integer = periodo.Mes_Contable
                 xglosa = periodo.Obs
 
@@ -95,7 +95,7 @@ Partial Public Class Tran_Documento_Recepcion_Honorario_Edit
                         If Documento_Recepcion_BL.Actualiza(BE) Then
 
 
-                            Grabar_Provision(c0, mes0, xglosa)
+                            Grabar_Provision(anioContable, mes0, xglosa)
 
                             Dim Id As Integer = 0
                             ' Nuevo returns the new provision id, and only a positive id counts as
