@@ -93,11 +93,11 @@ Public Class SeguimientoTransferencias
                     End If
                     BE.Fecha = Now
                     BE.IdAlmacen = gvPrincipal.GetFocusedRowCellValue("idalmacen_origen")
-                    Dim y = gvPrincipal.GetFocusedRowCellValue("idtipo")
+                    Dim idTipoTransferencia = gvPrincipal.GetFocusedRowCellValue("idtipo")
                     ' Any idtipo other than 5 or 6 leaves BEMovimiento as it was before this call.
-                    If y = 5 Then
+                    If idTipoTransferencia = 5 Then
                         BEMovimiento = Almacen_Movimiento_BL.Obtener(39)
-                    ElseIf y = 6 Then
+                    ElseIf idTipoTransferencia = 6 Then
                         BEMovimiento = Almacen_Movimiento_BL.Obtener(40)
                     End If
 
@@ -154,7 +154,7 @@ Public Class SeguimientoTransferencias
         BE.Numero_Documento_Factura = ""
         Dim item As Int32 = 0
         Dim d As Kardex_BE.DetalleBE
-        Dim D1 As New List(Of Kardex_BE.DetalleBE)
+        Dim listaDetalles As New List(Of Kardex_BE.DetalleBE)
         For Each ROW As DataRow In TBTemp.Rows
             d = New Kardex_BE.DetalleBE
             item += 1
@@ -191,9 +191,9 @@ Public Class SeguimientoTransferencias
             d.IdRequerimiento = 0
             d.Cantidad_Atendida_Requerimiento = 0
 
-            D1.Add(d)
+            listaDetalles.Add(d)
         Next
-        BE.Detalles = D1
+        BE.Detalles = listaDetalles
 
     End Sub
 
