@@ -32,162 +32,162 @@ Partial Public Class Tran_Documento_Venta_Ecuador_Edit
                 BE_Vou.Moneda = "$"
             End If
             Dim i As Integer = 0
-            Dim x As Voucher_BE.DetalleBE
+            Dim lineaVoucher As Voucher_BE.DetalleBE
             Dim dt As New List(Of Voucher_BE.DetalleBE)
             i = i + 1
-            x = New Voucher_BE.DetalleBE
-            x.Secuencia = i
+            lineaVoucher = New Voucher_BE.DetalleBE
+            lineaVoucher.Secuencia = i
             If BE.Codigo_Moneda = "01" Then
-                x.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("FACTURAS POR COBRAR MN", CType(BE.Fecha_Documento, Date).Year)
+                lineaVoucher.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("FACTURAS POR COBRAR MN", CType(BE.Fecha_Documento, Date).Year)
             Else
-                x.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("FACTURAS POR COBRAR ME", CType(BE.Fecha_Documento, Date).Year)
+                lineaVoucher.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("FACTURAS POR COBRAR ME", CType(BE.Fecha_Documento, Date).Year)
             End If
-            x.Partida = ""
-            x.Codigo_Concepto = 0
-            x.Tipo_Persona = BE.Tipo_Persona
-            x.IdPersona = BE.IdPersona
-            x.Glosa = BE.Glosa
-            x.Codigo_Documento = BE.Codigo_Documento
+            lineaVoucher.Partida = ""
+            lineaVoucher.Codigo_Concepto = 0
+            lineaVoucher.Tipo_Persona = BE.Tipo_Persona
+            lineaVoucher.IdPersona = BE.IdPersona
+            lineaVoucher.Glosa = BE.Glosa
+            lineaVoucher.Codigo_Documento = BE.Codigo_Documento
             ' Printed document number with zero padding, e.g. establishment 1, point 2, number 345
             ' gives "001-002-0000345".
-            x.Documento = BE.Numero_Establecimiento.ToString("000") & "-" & BE.Numero_Punto_Emision.ToString("000") & "-" & BE.Numero_Documento.ToString("0000000")
-            x.Centro_Costo = centro_costo
+            lineaVoucher.Documento = BE.Numero_Establecimiento.ToString("000") & "-" & BE.Numero_Punto_Emision.ToString("000") & "-" & BE.Numero_Documento.ToString("0000000")
+            lineaVoucher.Centro_Costo = centro_costo
             ' A credit note swaps every side. The receivable goes to credit and the VAT, item and
             ' transport lines go to debit, so the entry still balances in reverse.
             If Documento_BL.Obtener_Flag(BE.Codigo_Documento, "flag_notacredito") = "S" Then
-                x.DH = "H"
+                lineaVoucher.DH = "H"
             Else
-                x.DH = "D"
+                lineaVoucher.DH = "D"
             End If
             ' Needs a loaded customer. With no row in busCliente.Tabla this throws, the alert is
             ' shown, and BE_Vou.Detalles is left as it was because the assignment at the end is
             ' never reached.
-            x.Analitico = busCliente.Tabla.Rows(0)("numero_identidad")
-            x.Fecha = BE.Fecha_Documento
-            x.Fecha_Vencimiento = BE.Fecha_Vencimiento
-            x.IdProyecto = BE.IdProyecto
-            x.Flag_Inafecto = "N"
-            x.Flag_Afecto = "S"
-            x.Tipo_Cambio = BE_Vou.Tipo_Cambio
-            x.Codigo_Moneda = BE_Vou.Codigo_Moneda
-            x.Moneda = BE_Vou.Moneda
+            lineaVoucher.Analitico = busCliente.Tabla.Rows(0)("numero_identidad")
+            lineaVoucher.Fecha = BE.Fecha_Documento
+            lineaVoucher.Fecha_Vencimiento = BE.Fecha_Vencimiento
+            lineaVoucher.IdProyecto = BE.IdProyecto
+            lineaVoucher.Flag_Inafecto = "N"
+            lineaVoucher.Flag_Afecto = "S"
+            lineaVoucher.Tipo_Cambio = BE_Vou.Tipo_Cambio
+            lineaVoucher.Codigo_Moneda = BE_Vou.Codigo_Moneda
+            lineaVoucher.Moneda = BE_Vou.Moneda
             ' The same document-currency amount goes into both the Soles and Dolares fields. The
             ' currency is carried separately in Codigo_Moneda and Tipo_Cambio.
-            x.Importe_Soles = BE.Importe_Total
-            x.Importe_Dolares = BE.Importe_Total
-            dt.Add(x)
+            lineaVoucher.Importe_Soles = BE.Importe_Total
+            lineaVoucher.Importe_Dolares = BE.Importe_Total
+            dt.Add(lineaVoucher)
             i = i + 1
-            x = New Voucher_BE.DetalleBE
-            x.Secuencia = i
-            x.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("IVA COBRADO", CType(BE.Fecha_Documento, Date).Year)
-            x.Partida = ""
-            x.Codigo_Concepto = 0
-            x.Tipo_Persona = BE.Tipo_Persona
-            x.IdPersona = BE.IdPersona
-            x.Glosa = BE.Glosa
-            x.Codigo_Documento = BE.Codigo_Documento
-            x.Documento = BE.Numero_Establecimiento.ToString("000") & "-" & BE.Numero_Punto_Emision.ToString("000") & "-" & BE.Numero_Documento.ToString("0000000")
-            x.Centro_Costo = centro_costo
+            lineaVoucher = New Voucher_BE.DetalleBE
+            lineaVoucher.Secuencia = i
+            lineaVoucher.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("IVA COBRADO", CType(BE.Fecha_Documento, Date).Year)
+            lineaVoucher.Partida = ""
+            lineaVoucher.Codigo_Concepto = 0
+            lineaVoucher.Tipo_Persona = BE.Tipo_Persona
+            lineaVoucher.IdPersona = BE.IdPersona
+            lineaVoucher.Glosa = BE.Glosa
+            lineaVoucher.Codigo_Documento = BE.Codigo_Documento
+            lineaVoucher.Documento = BE.Numero_Establecimiento.ToString("000") & "-" & BE.Numero_Punto_Emision.ToString("000") & "-" & BE.Numero_Documento.ToString("0000000")
+            lineaVoucher.Centro_Costo = centro_costo
             If Documento_BL.Obtener_Flag(BE.Codigo_Documento, "flag_notacredito") = "S" Then
-                x.DH = "D"
+                lineaVoucher.DH = "D"
             Else
-                x.DH = "H"
+                lineaVoucher.DH = "H"
             End If
-            x.Analitico = busCliente.Tabla.Rows(0)("numero_identidad")
-            x.Fecha = BE.Fecha_Documento
-            x.Fecha_Vencimiento = BE.Fecha_Vencimiento
-            x.IdProyecto = BE.IdProyecto
-            x.Flag_Inafecto = "N"
-            x.Flag_Afecto = "S"
-            x.Tipo_Cambio = BE_Vou.Tipo_Cambio
-            x.Codigo_Moneda = BE_Vou.Codigo_Moneda
-            x.Moneda = BE_Vou.Moneda
-            x.Importe_Soles = BE.Importe_IGV
-            x.Importe_Dolares = BE.Importe_IGV
-            dt.Add(x)
+            lineaVoucher.Analitico = busCliente.Tabla.Rows(0)("numero_identidad")
+            lineaVoucher.Fecha = BE.Fecha_Documento
+            lineaVoucher.Fecha_Vencimiento = BE.Fecha_Vencimiento
+            lineaVoucher.IdProyecto = BE.IdProyecto
+            lineaVoucher.Flag_Inafecto = "N"
+            lineaVoucher.Flag_Afecto = "S"
+            lineaVoucher.Tipo_Cambio = BE_Vou.Tipo_Cambio
+            lineaVoucher.Codigo_Moneda = BE_Vou.Codigo_Moneda
+            lineaVoucher.Moneda = BE_Vou.Moneda
+            lineaVoucher.Importe_Soles = BE.Importe_IGV
+            lineaVoucher.Importe_Dolares = BE.Importe_IGV
+            dt.Add(lineaVoucher)
             For Each r As DataRow In TB.Rows
                 i = i + 1
-                x = New Voucher_BE.DetalleBE
-                x.Secuencia = i
+                lineaVoucher = New Voucher_BE.DetalleBE
+                lineaVoucher.Secuencia = i
                 ' The account is chosen by precedence: explicit account, then partida, then
                 ' accounting concept, then the product's category and line, then the general
                 ' "VENTAS BRUTAS" account. A row with none of these keeps an empty Cuenta.
                 If Trim(r("cuenta")) <> "" Then
-                    x.Cuenta = Trim(r("cuenta"))
+                    lineaVoucher.Cuenta = Trim(r("cuenta"))
                 ElseIf Trim(r("partida")) <> "" Then
-                    x.Cuenta = Partida_BL.Obtener_Cuenta(Trim(r("partida")), CType(BE.Fecha_Documento, Date).Year)
+                    lineaVoucher.Cuenta = Partida_BL.Obtener_Cuenta(Trim(r("partida")), CType(BE.Fecha_Documento, Date).Year)
                 ElseIf r("codigo_concepto") <> 0 Then
-                    x.Cuenta = Concepto_Contable_BL.Obtener_Cuenta(r("codigo_concepto"), CType(BE.Fecha_Documento, Date).Year)
+                    lineaVoucher.Cuenta = Concepto_Contable_BL.Obtener_Cuenta(r("codigo_concepto"), CType(BE.Fecha_Documento, Date).Year)
                 ElseIf Trim(r("codigo_producto")) <> "" Then
                     Dim prod As Producto_BE = Producto_BL.Obtener(r("codigo_producto"))
                     Dim cta_contable_linea As String = Producto_BL.obtenerCuentaVentaPorCategoriaYLinea(prod.Codigo_Categoria, prod.Codigo_Linea)
                     If cta_contable_linea <> "" Then
-                        x.Cuenta = cta_contable_linea
+                        lineaVoucher.Cuenta = cta_contable_linea
                     Else
-                        x.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("VENTAS BRUTAS", CType(BE.Fecha_Documento, Date).Year)
+                        lineaVoucher.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("VENTAS BRUTAS", CType(BE.Fecha_Documento, Date).Year)
                     End If
                 End If
-                x.Partida = Trim(r("partida"))
-                x.Codigo_Concepto = r("codigo_concepto")
-                x.Tipo_Persona = BE.Tipo_Persona
-                x.IdPersona = BE.IdPersona
-                x.Glosa = BE.Glosa
-                x.Codigo_Documento = BE.Codigo_Documento
-                x.Documento = BE.Numero_Establecimiento.ToString("000") & "-" & BE.Numero_Punto_Emision.ToString("000") & "-" & BE.Numero_Documento.ToString("0000000")
-                x.Centro_Costo = centro_costo
+                lineaVoucher.Partida = Trim(r("partida"))
+                lineaVoucher.Codigo_Concepto = r("codigo_concepto")
+                lineaVoucher.Tipo_Persona = BE.Tipo_Persona
+                lineaVoucher.IdPersona = BE.IdPersona
+                lineaVoucher.Glosa = BE.Glosa
+                lineaVoucher.Codigo_Documento = BE.Codigo_Documento
+                lineaVoucher.Documento = BE.Numero_Establecimiento.ToString("000") & "-" & BE.Numero_Punto_Emision.ToString("000") & "-" & BE.Numero_Documento.ToString("0000000")
+                lineaVoucher.Centro_Costo = centro_costo
                 If Documento_BL.Obtener_Flag(BE.Codigo_Documento, "flag_notacredito") = "S" Then
-                    x.DH = "D"
+                    lineaVoucher.DH = "D"
                 Else
-                    x.DH = "H"
+                    lineaVoucher.DH = "H"
                 End If
-                x.Analitico = busCliente.Tabla.Rows(0)("numero_identidad")
-                x.Fecha = BE.Fecha_Documento
-                x.Fecha_Vencimiento = BE.Fecha_Vencimiento
-                x.IdProyecto = BE.IdProyecto
-                x.Flag_Inafecto = "N"
-                x.Flag_Afecto = "S"
-                x.Tipo_Cambio = BE_Vou.Tipo_Cambio
-                x.Codigo_Moneda = BE_Vou.Codigo_Moneda
-                x.Moneda = BE_Vou.Moneda
+                lineaVoucher.Analitico = busCliente.Tabla.Rows(0)("numero_identidad")
+                lineaVoucher.Fecha = BE.Fecha_Documento
+                lineaVoucher.Fecha_Vencimiento = BE.Fecha_Vencimiento
+                lineaVoucher.IdProyecto = BE.IdProyecto
+                lineaVoucher.Flag_Inafecto = "N"
+                lineaVoucher.Flag_Afecto = "S"
+                lineaVoucher.Tipo_Cambio = BE_Vou.Tipo_Cambio
+                lineaVoucher.Codigo_Moneda = BE_Vou.Codigo_Moneda
+                lineaVoucher.Moneda = BE_Vou.Moneda
                 ' Each item line posts the amount without tax, e.g. total 112 minus tax 12 gives
                 ' 100. The tax is already posted on the single VAT line.
-                x.Importe_Soles = Format(r("importe_total") - r("importe_impuesto"), "n")
-                x.Importe_Dolares = Format(r("importe_total") - r("importe_impuesto"), "n")
-                dt.Add(x)
+                lineaVoucher.Importe_Soles = Format(r("importe_total") - r("importe_impuesto"), "n")
+                lineaVoucher.Importe_Dolares = Format(r("importe_total") - r("importe_impuesto"), "n")
+                dt.Add(lineaVoucher)
             Next
 
             ' A transport line is added only for a positive amount. Empty or non-numeric text
             ' gives Val 0, so no line is added.
             If Val(txtTransporte.EditValue) > 0 Then
-                x = New Voucher_BE.DetalleBE
+                lineaVoucher = New Voucher_BE.DetalleBE
                 i = i + 1
-                x.Secuencia = i
-                x.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("TRANSPORTE EN VENTAS", CType(BE.Fecha_Documento, Date).Year)
-                x.Partida = ""
-                x.Tipo_Persona = BE.Tipo_Persona
-                x.IdPersona = BE.IdPersona
-                x.Glosa = ""
-                x.Codigo_Documento = BE.Codigo_Documento
-                x.Documento = BE.Numero_Establecimiento.ToString("000") & "-" & BE.Numero_Punto_Emision.ToString("000") & "-" & BE.Numero_Documento.ToString("0000000")
-                x.Centro_Costo = centro_costo
+                lineaVoucher.Secuencia = i
+                lineaVoucher.Cuenta = General_BL.Obtener_Cuenta_Plan_Contable_Cuenta_Automatica("TRANSPORTE EN VENTAS", CType(BE.Fecha_Documento, Date).Year)
+                lineaVoucher.Partida = ""
+                lineaVoucher.Tipo_Persona = BE.Tipo_Persona
+                lineaVoucher.IdPersona = BE.IdPersona
+                lineaVoucher.Glosa = ""
+                lineaVoucher.Codigo_Documento = BE.Codigo_Documento
+                lineaVoucher.Documento = BE.Numero_Establecimiento.ToString("000") & "-" & BE.Numero_Punto_Emision.ToString("000") & "-" & BE.Numero_Documento.ToString("0000000")
+                lineaVoucher.Centro_Costo = centro_costo
                 If Documento_BL.Obtener_Flag(BE.Codigo_Documento, "flag_notacredito") = "S" Then
-                    x.DH = "D"
+                    lineaVoucher.DH = "D"
                 Else
-                    x.DH = "H"
+                    lineaVoucher.DH = "H"
                 End If
-                x.Analitico = busCliente.Tabla.Rows(0)("numero_identidad")
-                x.Fecha = BE.Fecha_Documento
-                x.Fecha_Vencimiento = BE.Fecha_Vencimiento
-                x.IdProyecto = BE.IdProyecto
+                lineaVoucher.Analitico = busCliente.Tabla.Rows(0)("numero_identidad")
+                lineaVoucher.Fecha = BE.Fecha_Documento
+                lineaVoucher.Fecha_Vencimiento = BE.Fecha_Vencimiento
+                lineaVoucher.IdProyecto = BE.IdProyecto
                 ' This is the only line flagged as both inafecto and afecto.
-                x.Flag_Inafecto = "S"
-                x.Flag_Afecto = "S"
-                x.Tipo_Cambio = BE_Vou.Tipo_Cambio
-                x.Codigo_Moneda = BE_Vou.Codigo_Moneda
-                x.Moneda = BE_Vou.Moneda
-                x.Importe_Soles = Format(txtTransporte.EditValue, "n")
-                x.Importe_Dolares = Format(txtTransporte.EditValue, "n")
-                dt.Add(x)
+                lineaVoucher.Flag_Inafecto = "S"
+                lineaVoucher.Flag_Afecto = "S"
+                lineaVoucher.Tipo_Cambio = BE_Vou.Tipo_Cambio
+                lineaVoucher.Codigo_Moneda = BE_Vou.Codigo_Moneda
+                lineaVoucher.Moneda = BE_Vou.Moneda
+                lineaVoucher.Importe_Soles = Format(txtTransporte.EditValue, "n")
+                lineaVoucher.Importe_Dolares = Format(txtTransporte.EditValue, "n")
+                dt.Add(lineaVoucher)
             End If
 
 
