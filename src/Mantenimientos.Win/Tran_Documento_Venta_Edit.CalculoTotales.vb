@@ -62,11 +62,11 @@ Partial Public Class Tran_Documento_Venta_Edit
                                         drP("flag_promocion") = "S"
                                         descuento_promociones = descuento_promociones + drP("precio_unitario")
                                     Next
-                                    Dim val As Integer = TB.Compute("count(flag_promocion)", "flag_promocion='S'")
+                                    Dim filasEnPromocion As Integer = TB.Compute("count(flag_promocion)", "flag_promocion='S'")
                                     ' When every row has the same price, no row is below the
                                     ' highest, so the first arrTemp(0) − 1 rows are flagged
                                     ' instead.
-                                    If val = 0 Then
+                                    If filasEnPromocion = 0 Then
                                         Dim cont As Integer = 0
                                         For Each drP As DataRow In TB.Rows
                                             cont += 1
@@ -84,8 +84,8 @@ Partial Public Class Tran_Documento_Venta_Edit
                                         drP("flag_promocion") = "S"
                                         descuento_promociones = descuento_promociones + drP("precio_unitario")
                                     Next
-                                    Dim val As Integer = TB.Compute("count(flag_promocion)", "flag_promocion='S'")
-                                    If val = 0 Then
+                                    Dim filasEnPromocion As Integer = TB.Compute("count(flag_promocion)", "flag_promocion='S'")
+                                    If filasEnPromocion = 0 Then
                                         Dim cont As Integer = 0
                                         For Each drP As DataRow In TB.Rows
                                             cont += 1
@@ -95,7 +95,7 @@ Partial Public Class Tran_Documento_Venta_Edit
                                                 descuento_promociones = descuento_promociones + drP("precio_unitario")
                                             End If
                                         Next
-                                    ElseIf val = 1 Then
+                                    ElseIf filasEnPromocion = 1 Then
                                         ' One row is already flagged, so the counter starts at 1.
                                         ' Unflagged rows are then added only until arrTemp(0) − 1
                                         ' rows are flagged in total.

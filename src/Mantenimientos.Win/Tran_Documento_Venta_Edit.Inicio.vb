@@ -43,10 +43,10 @@ Partial Public Class Tran_Documento_Venta_Edit
             ' answer.
             If objMC.Tag = "1" Then
                 If objMC.Respuesta = True Then
-                    Dim Auxiliar As String = gvDetalle.GetFocusedRowCellValue("codigo_producto")
+                    Dim codigoProducto As String = gvDetalle.GetFocusedRowCellValue("codigo_producto")
 
                     gvDetalle.DeleteSelectedRows()
-                    AlertControl1.Show(Me, "Éxito", "Se elimino el código " & Auxiliar, "", My.Resources.ok)
+                    AlertControl1.Show(Me, "Éxito", "Se elimino el código " & codigoProducto, "", My.Resources.ok)
                 End If
             End If
         Else
