@@ -27,16 +27,16 @@ Partial Public Class ProductosOC_Ventas
 
     Private Sub GridView1_CellValueChanging(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles gvDetalle.CellValueChanging
         Dim restar As Decimal = 0.0
-        Dim pendientes As Decimal = 0.0
+        Dim totalRecibido As Decimal = 0.0
 
 
         If e.Column.FieldName = "ok" Then
             ' Ticking is refused when the quantity being received plus what was already received
             ' reaches the ordered quantity. For example, with 10 ordered, 10 received and 0
             ' pending here, 10 >= 10 is refused, so a fully received line cannot be ticked.
-            pendientes = gvDetalle.GetFocusedRowCellValue("recepcionar") + gvDetalle.GetFocusedRowCellValue("cantidad_atendida")
+            totalRecibido = gvDetalle.GetFocusedRowCellValue("recepcionar") + gvDetalle.GetFocusedRowCellValue("cantidad_atendida")
             If CBool(e.Value) Then
-                If pendientes >= gvDetalle.GetFocusedRowCellValue("cantidad") Then
+                If totalRecibido >= gvDetalle.GetFocusedRowCellValue("cantidad") Then
                     AlertControl1.Show(Me, "Proceso denegado",
                               "No puede ingresar una cantidad mayor a lo comprado",
                               , My.Resources.problema)
@@ -99,13 +99,13 @@ Partial Public Class ProductosOC_Ventas
    , My.Resources.problema) : Exit Sub
         End If
         Dim r As DataRow
-        Dim ff As DataRow()
-        ff = TBDet.Select("ok='" & CBool(1) & "'")
+        Dim filasMarcadas As DataRow()
+        filasMarcadas = TBDet.Select("ok='" & CBool(1) & "'")
         Dim i As Integer = 0
         ' The first ticked row with a zero quantity stops the process and names its product code,
         ' so the receipt is only built when every ticked row has a quantity.
-        While i < ff.Length
-            r = ff(i)
+        While i < filasMarcadas.Length
+            r = filasMarcadas(i)
             If r.Item("recepcionar") = 0 Then
                 AlertControl1.Show(Me, "Denegado", "Debe ingresar una cantidad mayor a 0 para el código " & r.Item("codigo_producto") & ".", _
       , My.Resources.problema) : Exit Sub
