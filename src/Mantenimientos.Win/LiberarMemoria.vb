@@ -1,5 +1,5 @@
 ' Utilitarios.LiberarMemoria: the memory release helper the screens call after large loads. The
-' Utilitarios library that held it is not part of the project (Utilitarios is a different,
+' Utilitarios library that held it is not part of the project (src/Utilitarios is a different,
 ' C# library); this module adds it to the Utilitarios namespace. As a module, Imports Utilitarios
 ' also lets screens call Liberar() unqualified.
 Namespace Global.Utilitarios
