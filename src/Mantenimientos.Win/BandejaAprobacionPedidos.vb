@@ -151,9 +151,9 @@ Public Class BandejaAprobacionPedidos
 
                                 res = BLPedidos.aprobarPedido(CInt(currentRow("idpedido")), CInt(currentRow("idauditoria")))
                                 If res Then
-                                    Dim correr As RabbitMQ.EnviarColaMQ
-                                    correr = New RabbitMQ.EnviarColaMQ
-                                    correr.sendQueue("pedidos_up" & General.PrefijoColas, General.ListaDetMQ_Pedido_Aprobar, "", General.ConexionMQ, General.ConexionMQSQLCompact, Maquina)
+                                    Dim colaMQ As RabbitMQ.EnviarColaMQ
+                                    colaMQ = New RabbitMQ.EnviarColaMQ
+                                    colaMQ.sendQueue("pedidos_up" & General.PrefijoColas, General.ListaDetMQ_Pedido_Aprobar, "", General.ConexionMQ, General.ConexionMQSQLCompact, Maquina)
                                     Me.AlertControl1.Show(Me, "Exito", "Se Aprobo el documento " & currentRow("documento"), "", My.Resources.accept)
                                 End If
                             End If
@@ -167,9 +167,9 @@ Public Class BandejaAprobacionPedidos
                             ' A single order is put on the queue only when IDINTERFACE_PEDIDO and
                             ' IDPEDIDO_TIPO are both "1". Other approved orders send no message.
                             If gvCabecera.GetFocusedRowCellValue("IDINTERFACE_PEDIDO") = "1" And gvCabecera.GetFocusedRowCellValue("IDPEDIDO_TIPO") = "1" Then
-                                Dim correr As RabbitMQ.EnviarColaMQ
-                                correr = New RabbitMQ.EnviarColaMQ
-                                correr.sendQueue("pedidos_up" & General.PrefijoColas, General.ListaDetMQ_Pedido_Aprobar, "", General.ConexionMQ, General.ConexionMQSQLCompact, Maquina)
+                                Dim colaMQ As RabbitMQ.EnviarColaMQ
+                                colaMQ = New RabbitMQ.EnviarColaMQ
+                                colaMQ.sendQueue("pedidos_up" & General.PrefijoColas, General.ListaDetMQ_Pedido_Aprobar, "", General.ConexionMQ, General.ConexionMQSQLCompact, Maquina)
                             End If
 
                             Me.actualizar()
@@ -251,9 +251,9 @@ Public Class BandejaAprobacionPedidos
                     ' ran; its result is not checked.
                     Me.actualizar()
 
-                    Dim correr As RabbitMQ.EnviarColaMQ
-                    correr = New RabbitMQ.EnviarColaMQ
-                    correr.sendQueue("pedidos_up" & General.PrefijoColas, General.ListaDetMQ_Pedido_Desaprobar, "", General.ConexionMQ, General.ConexionMQSQLCompact, Maquina)
+                    Dim colaMQ As RabbitMQ.EnviarColaMQ
+                    colaMQ = New RabbitMQ.EnviarColaMQ
+                    colaMQ.sendQueue("pedidos_up" & General.PrefijoColas, General.ListaDetMQ_Pedido_Desaprobar, "", General.ConexionMQ, General.ConexionMQSQLCompact, Maquina)
 
                     Me.AlertControl1.Show(Me, "Exito", "Se Desaprobo el documento " & codigo_pedido, "", My.Resources.problema)
                 End If
@@ -316,9 +316,9 @@ Public Class BandejaAprobacionPedidos
 
                 ' The cancellation message is sent whichever business call ran, and its result is
                 ' not checked.
-                Dim correr As RabbitMQ.EnviarColaMQ
-                correr = New RabbitMQ.EnviarColaMQ
-                correr.sendQueue("pedidos_up" & General.PrefijoColas, General.ListaDetMQ_Pedido_Anular, "", General.ConexionMQ, General.ConexionMQSQLCompact, Maquina)
+                Dim colaMQ As RabbitMQ.EnviarColaMQ
+                colaMQ = New RabbitMQ.EnviarColaMQ
+                colaMQ.sendQueue("pedidos_up" & General.PrefijoColas, General.ListaDetMQ_Pedido_Anular, "", General.ConexionMQ, General.ConexionMQSQLCompact, Maquina)
             End If
         Else
 
