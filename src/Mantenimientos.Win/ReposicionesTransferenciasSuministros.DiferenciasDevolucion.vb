@@ -97,7 +97,7 @@ Partial Public Class ReposicionesTransferenciasSuministros
                                 ' Actualizar reloads the grid so that TB includes the new
                                 ' follow-up row. That row is what makes the duplicate check above
                                 ' refuse a second request.
-                                idReposicionNueva = Reposiciones_BL.Nuevo_Detalle(ListaDetalle)
+                                Reposiciones_BL.Nuevo_Detalle(ListaDetalle)
                                 Actualizar()
                             End If
                         End If
@@ -403,7 +403,7 @@ Partial Public Class ReposicionesTransferenciasSuministros
                                 Detalle.IdItem = "1"
                                 ListaDetalle.Add(Detalle)
                             Next
-                            idReposicionNueva = Reposiciones_BL.Nuevo_Detalle(ListaDetalle)
+                            Reposiciones_BL.Nuevo_Detalle(ListaDetalle)
                             Actualizar()
 
                         Else

@@ -70,7 +70,7 @@ Partial Public Class ReposicionesTransferenciasTelas
                                 list.Add(ReposicionesDeta)
                             Next
 
-                            idReposicionNueva = Reposiciones_BL.Nuevo_Detalle(list)
+                            Reposiciones_BL.Nuevo_Detalle(list)
                             ' Refreshing lets the new request and its origin link show in the
                             ' list.
                             Actualizar()
