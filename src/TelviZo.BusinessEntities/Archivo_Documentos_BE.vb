@@ -459,17 +459,12 @@ Public Class RegistroDocumentos_BE
             End Set
         End Property
 
-        ''' <summary>
-        ''' Glosa here is an Int32 over a String field, unlike the String glosa of the outer
-        ''' record. Setting 25 stores "25", and reading gives 25 back. Only this setter writes
-        ''' the field, so it holds either the digits of an Int32 or Nothing if never set.
-        ''' </summary>
-        Public Property Glosa() As Int32
+        Public Property Glosa() As String
             Get
-                Return CInt(_glosa)
+                Return _glosa
             End Get
-            Set(value As Int32)
-                _glosa = CStr(value)
+            Set(value As String)
+                _glosa = value
             End Set
         End Property
     End Class

@@ -41,4 +41,10 @@ Public Class EntitiesTests
         Assert.Equal(letras, Definiciones.Numeros_Letras(importe))
     End Sub
 
+    <Fact>
+    Public Sub RegistroDocumentosDetalle_Glosa_GuardaTexto()
+        Dim detalle As New RegistroDocumentos_BE.DetalleBE With {.Glosa = "FACTURAS DE ENERO"}
+        Assert.Equal("FACTURAS DE ENERO", detalle.Glosa)
+    End Sub
+
 End Class
