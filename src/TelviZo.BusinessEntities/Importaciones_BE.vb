@@ -245,11 +245,11 @@ Public Class Importaciones_BE
             End Set
         End Property
 
-        Public Property Codigo_moneda() As Integer
+        Public Property Codigo_moneda() As String
             Get
                 Return _codigo_moneda
             End Get
-            Set(ByVal Value As Integer)
+            Set(ByVal Value As String)
                 _codigo_moneda = Value
             End Set
         End Property

@@ -47,4 +47,11 @@ Public Class EntitiesTests
         Assert.Equal("FACTURAS DE ENERO", detalle.Glosa)
     End Sub
 
+    <Fact>
+    Public Sub ImportacionGasto_CodigoMoneda_GuardaElCodigoDeLaImportacion()
+        Dim importacion As New Importaciones_BE With {.codigo_moneda = "02"}
+        Dim gasto As New Importaciones_BE.AsignacionGastosBE With {.Codigo_moneda = importacion.codigo_moneda}
+        Assert.Equal("02", gasto.Codigo_moneda)
+    End Sub
+
 End Class
