@@ -492,15 +492,11 @@ Public Class Vehiculos_BE
         Private _descripcion As String
         Private _fechaVencimiento As Date
 
-        ''' <summary>
-        ''' This is a Decimal property over a String field. Setting 30 stores "30". Reading parses
-        ''' the text back: non-numeric text throws InvalidCastException, and Nothing reads as 0.
-        ''' </summary>
-        Property Descripcion() As Decimal
+        Property Descripcion() As String
             Get
                 Return _descripcion
             End Get
-            Set(ByVal value As Decimal)
+            Set(ByVal value As String)
                 _descripcion = value
             End Set
         End Property

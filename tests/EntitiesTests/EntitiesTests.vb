@@ -54,4 +54,10 @@ Public Class EntitiesTests
         Assert.Equal("02", gasto.Codigo_moneda)
     End Sub
 
+    <Fact>
+    Public Sub VehiculoExpiracion_Descripcion_GuardaTexto()
+        Dim expiracion As New Vehiculos_BE.ExpiracionesBE With {.Descripcion = "SOAT", .FechaVencimiento = #12/31/2027#}
+        Assert.Equal("SOAT", expiracion.Descripcion)
+    End Sub
+
 End Class
