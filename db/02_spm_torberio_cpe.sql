@@ -252,7 +252,8 @@ BEGIN
 END $$;
 
 -- Documents: '01' by type and number (cTipoDocumentoEmisor, cNumeroDocumento) when both are given,
--- else by IDDocumento; '02' saves on the same key; '08' reads a range of numbers of one series.
+-- else by IDDocumento; '02' saves on the same key, keeping cFechaEmision's first 10 characters as SQL
+-- Server keeps of a varchar(10) argument; '08' reads a range of numbers of one series.
 CREATE FUNCTION torberio_cpe.HDocumento_Mnt(
   IDDocumento int DEFAULT NULL,
   cFechaEmision text DEFAULT NULL,
@@ -329,7 +330,7 @@ BEGIN
         vcNomArchivo, cEstadoArchivo, cCodigoResultado, vcDetalleResultado, vcDireccionAdquiriente,
         vcOtrosCargos, cCodigoTipoMontoDescuento, vcMontoDescuento, cUbigeo, cCorreo, nTipCam, ArchivoCDR,
         ArchivoPDF, ArchivoXML, ArchivoZIP)
-      VALUES (HDocumento_Mnt.cFechaEmision, HDocumento_Mnt.vcFirmaDigital, HDocumento_Mnt.vcFR_SIG,
+      VALUES (left(HDocumento_Mnt.cFechaEmision, 10), HDocumento_Mnt.vcFirmaDigital, HDocumento_Mnt.vcFR_SIG,
               HDocumento_Mnt.vcRazonSocialEmisor, HDocumento_Mnt.vcNombreComercialEmisor,
               HDocumento_Mnt.cRucEmisor, HDocumento_Mnt.cTipoDocumentoEmisor, HDocumento_Mnt.cNumeroDocumento,
               HDocumento_Mnt.cCodigoTipoNota, HDocumento_Mnt.vcRucAdquiriente,
@@ -354,7 +355,7 @@ BEGIN
       RETURNING IDDocumento INTO id;
     ELSE
       UPDATE torberio_cpe.HDocumento SET
-        cFechaEmision = HDocumento_Mnt.cFechaEmision, vcFirmaDigital = HDocumento_Mnt.vcFirmaDigital, vcFR_SIG =
+        cFechaEmision = left(HDocumento_Mnt.cFechaEmision, 10), vcFirmaDigital = HDocumento_Mnt.vcFirmaDigital, vcFR_SIG =
         HDocumento_Mnt.vcFR_SIG, vcRazonSocialEmisor = HDocumento_Mnt.vcRazonSocialEmisor,
         vcNombreComercialEmisor = HDocumento_Mnt.vcNombreComercialEmisor, cRucEmisor =
         HDocumento_Mnt.cRucEmisor, cTipoDocumentoEmisor = HDocumento_Mnt.cTipoDocumentoEmisor,

@@ -195,7 +195,7 @@ namespace SPM
 
         }
         /// <summary>
-        /// Reads a pipe-separated invoice file into dsFactura and then saves the items through
+        /// Reads a pipe-separated invoice file into dsFactura and then saves the invoice through
         /// GuardarDocBD. The data set must come from DefineDatasetSUNAT, because rows are added by
         /// index: Tables[0] is the header and Tables[1] is the items. Any exception, including a
         /// short line, a value that cannot be converted into a Double column, or a failure while
@@ -436,9 +436,10 @@ namespace SPM
 
 
         /// <summary>
-        /// Maps the header and item rows into business entities and saves each item through
-        /// fnInsUpdDDocumento. Each item's result is collected in lResultado. The returned DataSet
-        /// holds only two empty tables, FacturaG and FacturaD.
+        /// Maps the header and item rows into business entities and saves each header through
+        /// fnInsUpdHDocumento, then each item through fnInsUpdDDocumento. Each item's result is
+        /// collected in lResultado. The returned DataSet holds only two empty tables, FacturaG and
+        /// FacturaD.
         /// </summary>
         public DataSet GuardarDocBD(DataTable dtFactura, DataTable dtFacturaDet)
         {
@@ -503,7 +504,7 @@ namespace SPM
                 // is the decimal separator, and throws otherwise. A value such as "0.00" takes the
                 // parse path.
                 objHDocumentoBE.nTipCam = dr["nTipCam"].ToString() == "0" || dr["nTipCam"].ToString() == "" ? 0M : Convert.ToDecimal(dr["nTipCam"].ToString());
-                
+                objHDocumentoBL.fnInsUpdHDocumento(objHDocumentoBE);
 
             }
 

@@ -79,6 +79,33 @@ namespace SpmInvoiceTests
         }
 
         [Fact]
+        public void CargaLaFacturaTxtGuardaSuCabeceraConSusLineas()
+        {
+            using (var cn = new SqlConnection(Conexion))
+            {
+                cn.Open();
+                new SqlCommand("DELETE FROM HDocumento WHERE cTipoDocumentoEmisor = '01' AND cNumeroDocumento = 'F001-123'", cn).ExecuteNonQuery();
+            }
+
+            Cargar(out DataSet retorno);
+
+            Assert.Equal(2, retorno.Tables.Count);
+            using (var cn = new SqlConnection(Conexion))
+            using (var cmd = new SqlCommand("SELECT h.vcNomArchivo, h.vcImporteTotal, (SELECT COUNT(*) FROM DDocumento d WHERE d.IDDocumento = h.IDDocumento) AS lineas " +
+                "FROM HDocumento h WHERE h.cTipoDocumentoEmisor = '01' AND h.cNumeroDocumento = 'F001-123'", cn))
+            {
+                cn.Open();
+                using (var dr = cmd.ExecuteReader())
+                {
+                    Assert.True(dr.Read());
+                    Assert.Equal(Nombre, dr["vcNomArchivo"]);
+                    Assert.Equal(118d, Convert.ToDouble(dr["vcImporteTotal"], System.Globalization.CultureInfo.InvariantCulture));
+                    Assert.Equal(2, Convert.ToInt32(dr["lineas"]));
+                }
+            }
+        }
+
+        [Fact]
         public void FnXmLEscribeFacturaYNotaDeCreditoFirmadas()
         {
             DataSet ds = Factura();
