@@ -18,7 +18,7 @@ Public Class ImportacionTests
         d("idorden") = orden : d("codigo_producto") = "X1" : d("cantidad") = 10 : d("valor_fob") = 100 : d("total_valorizado") = 130
         TBDet.Rows.Add(d)
         Dim g = TBGastos.NewRow()
-        g("idimportacion_concepto") = 1 : g("importe_total_mn") = 30 : g("codigo_estado") = "01" : g("flag_automatico") = "S"
+        g("idimportacion_concepto") = 1 : g("importe_total_mn") = 30 : g("codigo_estado") = "01" : g("flag_automatico") = "S" : g("codigo_moneda") = "02"
         TBGastos.Rows.Add(g)
         Dim BE As New Importaciones_BE With {.glosa = "IMPORTACION PRUEBA", .codigo_moneda = "02", .fecha_Embarque = Today}
         BL.nuevo(BE, TBCompras, TBDet, TBGastos, TBGastos)
@@ -29,6 +29,7 @@ Public Class ImportacionTests
         Assert.Equal(130D, CDec(BL.traerDetalles(BE.Idimportacion).Rows(0)("total_valorizado")))
         Assert.Equal("FLETE", BL.traerDetalleGastos(BE.Idimportacion).Rows(0)("concepto"))
         Assert.Equal("S", BL.traerDetalleGastos(BE.Idimportacion).Rows(0)("flag_automatico"))
+        Assert.Equal("02", BL.traerImportacionPoriD(BE.Idimportacion).Gastos(0).Codigo_moneda)
         Assert.Empty(Compra_Orden_BL.Listar_Todos_Cabecera_Impo(Nothing, Nothing, "a.local_exterior='E'", BL.traerCompras(BE.Idimportacion)).Select("idorden=" & orden))
 
         Assert.True(BL.cambiarEstado(BE.Idimportacion, fila("idauditoria"), "15", "CAMBIO AL ESTADO CERRADO"))

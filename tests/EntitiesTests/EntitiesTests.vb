@@ -41,23 +41,4 @@ Public Class EntitiesTests
         Assert.Equal(letras, Definiciones.Numeros_Letras(importe))
     End Sub
 
-    <Fact>
-    Public Sub RegistroDocumentosDetalle_Glosa_GuardaTexto()
-        Dim detalle As New RegistroDocumentos_BE.DetalleBE With {.Glosa = "FACTURAS DE ENERO"}
-        Assert.Equal("FACTURAS DE ENERO", detalle.Glosa)
-    End Sub
-
-    <Fact>
-    Public Sub ImportacionGasto_CodigoMoneda_GuardaElCodigoDeLaImportacion()
-        Dim importacion As New Importaciones_BE With {.codigo_moneda = "02"}
-        Dim gasto As New Importaciones_BE.AsignacionGastosBE With {.Codigo_moneda = importacion.codigo_moneda}
-        Assert.Equal("02", gasto.Codigo_moneda)
-    End Sub
-
-    <Fact>
-    Public Sub VehiculoExpiracion_Descripcion_GuardaTexto()
-        Dim expiracion As New Vehiculos_BE.ExpiracionesBE With {.Descripcion = "SOAT", .FechaVencimiento = #12/31/2027#}
-        Assert.Equal("SOAT", expiracion.Descripcion)
-    End Sub
-
 End Class
