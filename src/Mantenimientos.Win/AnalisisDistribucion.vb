@@ -141,7 +141,12 @@ Public Class AnalisisDistribucion
                     ' Example: 10 boxes out and 3 boxes back in leave a balance of 7.
                     cajas = cajascons - cajas
 
-                    botellas = botellas
+                    ' With no loose bottles back, the balance keeps the loose bottles that went out,
+                    ' with one box more, since CONSOLIDADO takes one box off when bottles remain.
+                    If botellas = 0 And botellascons < 0 Then
+                        cajas = cajas + 1
+                        botellas = -botellascons
+                    End If
 
 
                     Dim dr_liqui As DataRow = TBLiqui.NewRow

@@ -298,6 +298,33 @@ Public Class PantallasDistribucionTests
         End Using
     End Sub
 
+    ''' <summary>Análisis de distribución: an order that sends out 30 bottles of a product sold by the case of 12 (2 cases and 6 bottles)
+    ''' and gets none back keeps those 2 cases and 6 bottles in its balance (CONSOLIDADO).</summary>
+    <Fact>
+    Public Sub Analisis_de_distribucion_guarda_las_botellas_sueltas_que_salieron()
+        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA BOTELLAS"})
+        OrdenDistribucion_BL.activarOD(od)
+        Dim producto = "AD" & (Now.Ticks Mod 100000000).ToString
+        Ejecutar("INSERT INTO producto (codigo_producto, producto, codigo_unimed, codigo_categoria, categoria, codigo_estado) VALUES (@p, 'BOTELLA DE PRUEBA', '05', 6, 'ENVASES', '01')", "@p", producto)
+        Dim k = CInt(Ejecutar("INSERT INTO kardex (idalmacen, codigo_documento, numero_serie, numero_documento, fecha, idmovimiento, tipo_movimiento, iddistribucion, codigo_estado) " &
+                              "VALUES (1, '008', 1, 1, @f, 41, 'S', @od, '01') RETURNING idkardex", "@f", Now, "@od", od))
+        Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad) VALUES (@k, 1, @p, '05', 30)", "@k", k, "@p", producto)
+        Try
+            Using pantalla As New AnalisisDistribucion
+                pantalla.Show()
+                pantalla.hilo_inicio()
+                Dim campo = Function(n As String) GetType(AnalisisDistribucion).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(pantalla)
+                Assert.Equal("", campo("msje_error"))
+                Dim saldo = DirectCast(campo("TB"), DataTable).Select("iddistribucion = " & od & " AND tipo_movimiento = '3. CONSOLIDADO'").Single()
+                Assert.Equal({2D, 6D}, {CDec(saldo("cajas")), CDec(saldo("botellas"))})
+            End Using
+        Finally
+            Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", k)
+            Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", k)
+            Ejecutar("DELETE FROM producto WHERE codigo_producto = @p", "@p", producto)
+        End Try
+    End Sub
+
     ''' <summary>Distribución: Grabar on a new distribution order (OrdenDistribucionEdit) with no seller chosen is refused and writes no
     ''' order.</summary>
     <Fact>
