@@ -115,6 +115,7 @@ Public Class ConductorEdit
     ''' Overwrites the same BE instance on every save attempt.
     ''' </summary>
     Sub preparar()
+        BE.Idconductor = Id
         BE.Nombres = txtNombres.EditValue
         BE.Apellido_paterno = txtPaterno.EditValue
         BE.Apellido_materno = txtMaterno.EditValue

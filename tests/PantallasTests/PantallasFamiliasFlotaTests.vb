@@ -90,6 +90,27 @@ Public Class PantallasFamiliasFlotaTests
         End Try
     End Sub
 
+    ''' <summary>Flota > Conductores: Editar opens ConductorEdit with the driver's id; Guardar with its fields filled updates that driver.</summary>
+    <Fact>
+    Public Sub ConductorEditGrabaLosCambiosDelConductorAbierto()
+        Dim id = CInt(Ejecutar("INSERT INTO conductor (nombres, apellido_paterno, apellido_materno, numero_identidad, numero_licencia) " &
+                               "VALUES ('JUAN', 'PEREZ', 'DIAZ', '40000001', 'Q40000001') RETURNING idconductor"))
+        Try
+            Using pantalla As New ConductorEdit With {.Id = id}
+                pantalla.Show()
+                Ctl(pantalla, "txtNombres").EditValue = "JUAN CARLOS"
+                Ctl(pantalla, "txtPaterno").EditValue = "PEREZ"
+                Ctl(pantalla, "txtMaterno").EditValue = "DIAZ"
+                Ctl(pantalla, "txtLicencia").EditValue = "Q40000001"
+                Ctl(pantalla, "txtIdentidad").EditValue = "40000001"
+                Ctl(pantalla, "btnGuardar").PerformClick()
+            End Using
+            Assert.Equal("JUAN CARLOS", CStr(Ejecutar("SELECT nombres FROM conductor WHERE idconductor = @c", "@c", id)))
+        Finally
+            Ejecutar("DELETE FROM conductor WHERE idconductor = @c", "@c", id)
+        End Try
+    End Sub
+
     ''' <summary>Its worker does next to nothing, so it may complete before the screen's thread goes on after starting it:
     ''' each refresh must still report its progress and throw nothing. Threads that keep the processors busy, as on a loaded
     ''' machine, take the screen's thread off the processor more often at that point.</summary>
