@@ -310,10 +310,10 @@ Partial Public Class ContabilizarVentas
                                 BEVouDet.Tipo_Cambio = BEVou.Tipo_Cambio
                                 BEVouDet.Codigo_Moneda = BEVou.Codigo_Moneda
                                 BEVouDet.Moneda = BEVou.Moneda
-                                ' Fixed amounts, not taken from the movement row or the exchange
-                                ' rate.
-                                Dim imp As Decimal = 149
-                                Dim impUSD As Decimal = 51.38D
+                                ' The movement's amount, in dollars at the document's exchange
+                                ' rate, as the card lines take it.
+                                Dim imp As Decimal = Math.Round(row("importe_total"), 2)
+                                Dim impUSD As Decimal = Math.Round(row("importe_total") / rowBB("tipo_cambio"), 2, MidpointRounding.AwayFromZero)
                                 BEVouDet.Importe_Soles = imp
                                 BEVouDet.Importe_Dolares = impUSD
                                 listadovoucher.Add(BEVouDet)

@@ -454,6 +454,22 @@ Public Class PantallasFinanzasTests
         Assert.StartsWith(Ejecutar("SELECT codigo_libro FROM voucher WHERE idvoucher = @v", "@v", fila("idvoucher_cobranza")) & "-", CStr(fila("cobranza")))
     End Sub
 
+    ''' <summary>Contabilizar Ventas (318): a point-of-sale sale paid part in cash and part with a consumption voucher (012) debits the voucher's
+    ''' part, as paid, to discounts, balanced.</summary>
+    <Fact>
+    Public Sub VentaConValeSeContabilizaPorLoPagado()
+        Dim id = DocumentoVenta_BL.NuevoComercial(Venta.Nueva(80D, Today, "0001", Venta.Pago("001", "01", 50D), Venta.Pago("012", "01", 30D)), Nothing, Nothing)
+        Using F As New ContabilizarVentas
+            F.Show()
+            F.actualizar_inicio() : F.actualizar_fin()
+            DirectCast(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion=" & id)(0)("ok") = True
+            F.voucherInicio()
+        End Using
+        Dim fila = Documento_Transaccion_BL.Listar_Todos_Cabecera(Nothing, Nothing, "a.idtransaccion=" & id, Pos:=True).Rows(0)
+        Assert.Equal("D 1031 50.00 13.33, D 709 30.00 8.00, H 1212 80.00 21.33", Ejecutar("SELECT string_agg(dh || ' ' || cuenta || ' ' || importe_soles || ' ' || importe_dolares, ', ' " &
+                                                    "ORDER BY dh, cuenta) FROM voucher_detalle WHERE idvoucher = @v", "@v", fila("idvoucher_cobranza")))
+    End Sub
+
     ''' <summary>Contabilizar Ventas (318) posts a ticket credit note (069, stored negative as the POS note screen saves it) and a Reg. Doc. Ventas one
     ''' (003, stored positive) on their own amounts, the receivable to the credit and its tax and revenue to the debit, balanced in soles and dollars.</summary>
     <Fact>
