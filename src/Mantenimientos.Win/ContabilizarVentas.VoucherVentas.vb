@@ -193,8 +193,8 @@ Partial Public Class ContabilizarVentas
                 '       eso de los productos se cargan en positivo y el total en negativo
 
                 If row("codigo_estado") <> "05" Then
-                    ' IMporteCoef is declared outside the account loop. In the 149 branch each
-                    ' account's sum is added onto the value left by the previous account.
+                    ' IMporteCoef is declared outside the account loop. Each account starts its
+                    ' sum from 0, so it holds only that account's amount.
                     Dim IMporteCoef As Decimal = 0
                     For Each CtaCoe As Object In listCof
                         ' Comparing a string to Nothing is true for an empty string, so empty
@@ -228,6 +228,7 @@ Partial Public Class ContabilizarVentas
                             'SE CALCULA DEACUERDO LA CUENTA
                             If ccc = Nothing Then
                                 If General.CredencialSistema = 149 Then
+                                    IMporteCoef = 0
                                     For Each det_producto As DataRow In lDetalleGenerico.Select("cuenta_vta='" & CtaCoe & "'")
                                         IMporteCoef = IMporteCoef + (det_producto("precio_unitario") * det_producto("cantidad"))
                                     Next
