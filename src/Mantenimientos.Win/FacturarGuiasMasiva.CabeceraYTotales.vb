@@ -116,7 +116,7 @@ Partial Public Class FacturarGuiasMasiva
         sum_impuesto = (sum_importe * (IGV / 100))
         sum_totales = sum_importe + sum_impuesto
 
-        If chIncluyeIGV.EditValue = "N" Then 'NO INCLUYE IGV
+        If chIncluyeIGV.EditValue = "N" Then 'INCLUYE IGV ("N" is the box checked)
             txtImporteDescuento.EditValue = sum_descuentos
             ' Here net and tax are split out of sum_importe, and the total stays sum_importe plus
             ' exempt. For example, 118 becomes 100 net and 18 tax, and the total is 118 plus
@@ -126,7 +126,7 @@ Partial Public Class FacturarGuiasMasiva
             txtImporteTotal.EditValue = sum_importe + sum_inafectas
             txtImporteInafecto.EditValue = sum_inafectas
 
-        Else 'INCLUYE IGV
+        Else 'NO INCLUYE IGV
             txtImporteDescuento.EditValue = sum_descuentos
             ' Here tax is added on top. For example, 100 net plus 18 tax gives 118, and the total
             ' is 118 plus exempt.
