@@ -1648,7 +1648,7 @@ Partial Class DMVentas
         Me.cboTemporadas.Size = New System.Drawing.Size(157, 22)
         Me.cboTemporadas.TabIndex = 252
         Me.cboTemporadas.Tabla = Nothing
-        Me.cboTemporadas.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Ubigeo
+        Me.cboTemporadas.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Temporadas
         Me.cboTemporadas.VerRegistro = False
         '
         'cboMarca

@@ -79,6 +79,23 @@ Public Class PantallasFTests
         End Try
     End Sub
 
+    ''' <summary>The season chosen in the Temporada box (VERANO) keeps the sales of that season's product and leaves out the other's.</summary>
+    <Fact>
+    Public Sub DMVentasFiltraPorLaTemporadaElegida()
+        Dim ids = {Venta(New Date(1987, 8, 10), "1000100001", 2, 20), Venta(New Date(1987, 8, 11), "2000100001", 3, 30)}
+        Try
+            Using pantalla As New DMVentas
+                pantalla.Show()
+                Ctl(pantalla, "cboTemporadas").Buscar(False, "VERANO")
+                Assert.Equal("VERANO", Ctl(pantalla, "cboTemporadas").Descripcion)
+                Consultar(pantalla, New Date(1987, 8, 1), New Date(1987, 8, 31), "", "btnActualizar")
+                Assert.Equal({"1000100001"}, Tabla(pantalla, "PivotGridControl1").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("codigo_producto"))).Distinct())
+            End Using
+        Finally
+            BorrarVentas(ids)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DMTXD_B2BActualizarTomaLasVentasDelTXDMarcado()
         Dim codigo = "PFTX" & Now.Ticks Mod 100000000
