@@ -1363,7 +1363,7 @@ Partial Class DMVentas
         Me.cboDistrito2.Codigo = Nothing
         Me.cboDistrito2.Descripcion = Nothing
         Me.cboDistrito2.Editar = False
-        Me.cboDistrito2.Filtro = "identificador='TEMPORADAS'"
+        Me.cboDistrito2.Filtro = "tipo_ubigeo=3"
         Me.cboDistrito2.Flag_Masivo = False
         Me.cboDistrito2.Flag_Sede_Central = False
         Me.cboDistrito2.Fuente = New System.Drawing.Font("Tahoma", 8.25!)
@@ -1396,7 +1396,7 @@ Partial Class DMVentas
         Me.cboProvincia2.Codigo = Nothing
         Me.cboProvincia2.Descripcion = Nothing
         Me.cboProvincia2.Editar = False
-        Me.cboProvincia2.Filtro = "identificador='TEMPORADAS'"
+        Me.cboProvincia2.Filtro = "tipo_ubigeo=2"
         Me.cboProvincia2.Flag_Masivo = False
         Me.cboProvincia2.Flag_Sede_Central = False
         Me.cboProvincia2.Fuente = New System.Drawing.Font("Tahoma", 8.25!)

@@ -37,9 +37,9 @@ Public Class BusquedasTests
     End Function
 
     ''' <summary>Finders whose screen names a kind that other screens use for another list (a document finder on
-    ''' Cliente, account finders on Cliente, seasons on Ubigeo or Generico, products on Todos): the
+    ''' Cliente, account finders on Cliente, seasons on Generico, products on Todos): the
     ''' kind stays what its other callers need.</summary>
-    Private Shared ReadOnly OtraLista As String() = {"CobranzaDocumento.busDocRef", "LineaContableCuentasEdit.cboCuenta", "DMVentas.cbo",
+    Private Shared ReadOnly OtraLista As String() = {"CobranzaDocumento.busDocRef", "LineaContableCuentasEdit.cboCuenta",
         "DMProfundidad.cboTemporada", "TransformacionesEdit.cboProducto"}
 
     <Fact>
