@@ -279,7 +279,7 @@ Partial Class DistribucionUnidades
         Me.GridColumn3.Caption = "Cant. Atendida"
         Me.GridColumn3.DisplayFormat.FormatString = "n2"
         Me.GridColumn3.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.GridColumn3.FieldName = "cantidad"
+        Me.GridColumn3.FieldName = "cantatendida"
         Me.GridColumn3.Name = "GridColumn3"
         Me.GridColumn3.OptionsColumn.AllowEdit = False
         Me.GridColumn3.Visible = True

@@ -903,4 +903,25 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
+    ''' <summary>Distribución de Unidades shows in Cant. Atendida what the order has attended of the product (the caller's
+    ''' cantidad_atendida, that MostrarPreDist stamps on each row), beside the row's requested Cantidad.</summary>
+    <Fact>
+    Public Sub DistribucionUnidadesMuestraLaCantidadAtendida()
+        Using pantalla As New DistribucionUnidades With {.IdOrden = 0, .codigo_Producto = "1000100001", .CantiOC = 20, .cantidad_atendida = 7, .IdAlmacen = 1}
+            pantalla.Show()
+            ' a distribution row as the grid's rows carry it (MostrarPreDist and Agregar fill these columns)
+            Dim tabla As New DataTable
+            For Each c In {"idorden", "codigo_producto", "secuencia", "idempresa", "empresa", "codigo_marca", "marca", "cantidad", "porcentaje", "responsable",
+                           "cantatendida", "stockfecha", "idcategoria", "categoria", "idlinea", "linea"}
+                tabla.Columns.Add(c, If(c = "cantidad" OrElse c = "cantatendida", GetType(Decimal), GetType(Object)))
+            Next
+            tabla.Rows.Add(0, "1000100001", 1, 1, "EMPRESA", 1, "TELVIZO", 10D, 50D, "PRUEBA", 0D, 0, 1, "ROPA", 1, "PANTALONES")
+            pantalla.TB_DistTRF = tabla
+            GetType(DistribucionUnidades).GetMethod("MostrarPreDist", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pantalla, Nothing)
+            Dim vista = Ctl(pantalla, "gvPrincipal")
+            Assert.Equal(10D, CDec(vista.GetRowCellValue(0, Ctl(pantalla, "GridColumn6"))))
+            Assert.Equal(7D, CDec(vista.GetRowCellValue(0, Ctl(pantalla, "GridColumn3"))))
+        End Using
+    End Sub
+
 End Class
