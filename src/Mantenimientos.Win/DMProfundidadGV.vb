@@ -41,9 +41,9 @@ Public Class DMProfundidadGV
     End Sub
     Public Sub editar()
         If btnEditar.Visibility = Nothing Then
-            If Not gvPrincipal.GetFocusedRowCellValue("") = Nothing Then
+            If Not gvPrincipal.GetFocusedRowCellValue("idpartida") = Nothing Then
                 Dim frm As New CriteriosExteriorEdit
-                frm.Id = gvPrincipal.GetFocusedRowCellValue("")
+                frm.Id = gvPrincipal.GetFocusedRowCellValue("idpartida")
                 frm.ShowDialog()
                 If frm.Tag = "1" Then actualizar()
             End If
@@ -68,7 +68,7 @@ Public Class DMProfundidadGV
         End If
     End Sub
     Public Sub eliminar()
-        If Not gvPrincipal.GetFocusedRowCellValue("") = Nothing Then
+        If Not gvPrincipal.GetFocusedRowCellValue("idpartida") = Nothing Then
             Dim msg As New Mensaje_Confirmacion
             msg.Titulo = "Pregunta"
             msg.Mensaje = "¿Esta seguro de eliminar el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"

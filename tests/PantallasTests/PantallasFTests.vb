@@ -129,6 +129,38 @@ Public Class PantallasFTests
         End Try
     End Sub
 
+    ''' <summary>DMProfundidadGV with a row focused: Editar (its button shown) opens the row's idpartida, Eliminar answered Sí deletes that document.</summary>
+    <Fact>
+    Public Sub DMProfundidadGVEditaYEliminaLaFilaEnfocada()
+        Dim id = Venta(New Date(1987, 9, 10), "1000100001", 1, 10)
+        Try
+            Using pantalla As New DMProfundidadGV, t As New Timer With {.Interval = 200}
+                pantalla.Show()
+                Dim tabla As New DataTable
+                tabla.Columns.Add("idpartida", GetType(Integer))
+                tabla.Columns.Add("documento")
+                tabla.Rows.Add(id, "B001-77")
+                Ctl(pantalla, "gcPrincipal").DataSource = tabla
+                Dim abierto = 0
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of CriteriosExteriorEdit).ToList()
+                                           abierto = f.Id
+                                           f.Close()
+                                       Next
+                                   End Sub
+                Ctl(pantalla, "btnEditar").Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                t.Start()
+                pantalla.editar()
+                t.Stop()
+                Assert.Equal(id, abierto)
+                Confirmando(Sub() pantalla.eliminar())
+                Assert.Null(Ejecutar("SELECT idtransaccion FROM cabecera_documento WHERE idtransaccion = @id", "@id", id))
+            End Using
+        Finally
+            BorrarVentas(id)
+        End Try
+    End Sub
+
     ''' <summary>DM Actualizar's cost tabs: a product's average cost (weighted by the units sold) and its company.</summary>
     <Fact>
     Public Sub DMVentasEditDaElCostoPromedioYLaEmpresaDelProducto()
