@@ -278,6 +278,26 @@ Public Class PantallasInventarioReposicionTests
         Next
     End Sub
 
+    ''' <summary>DevolucionCD: a click on the grid while the list is loading loads the lines, and their end leaves Actualizar and Buscar
+    ''' locked until the list's own end, so neither can start the busy list worker again.</summary>
+    <Fact>
+    Public Sub DevolucionCDDetalleNoLiberaLosBotonesMientrasCargaLaLista()
+        Using pantalla As New DevolucionCD, espera As New Threading.ManualResetEventSlim(False)
+            Dim lista = DirectCast(Ctl(pantalla, "hiloDatos"), System.ComponentModel.BackgroundWorker)
+            ' the list's load is held running until the lines have loaded
+            AddHandler lista.DoWork, Sub() espera.Wait(60000)
+            pantalla.Show()
+            Assert.True(lista.IsBusy)
+            pantalla.detalle()
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
+            Assert.False(Ctl(pantalla, "btnActualizar").Enabled)
+            Assert.False(Ctl(pantalla, "btnBuscar").Enabled)
+            espera.Set()
+            Terminado(lista)
+            Assert.True(Ctl(pantalla, "btnActualizar").Enabled)
+        End Using
+    End Sub
+
     ''' <summary>Transferencias (264): a unit dispatched from ALMACEN PRINCIPAL, received in Recepción de Partes de Salida (210, which opens its
     ''' parte in ParteEdit), is in ALMACEN TIENDA at the origin's average cost.</summary>
     <Fact>
