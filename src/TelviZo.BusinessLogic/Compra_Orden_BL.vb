@@ -425,9 +425,14 @@ Public Class Compra_Orden_BL
                                          "@p", CStr(Codigo_Producto), "@a", FilasCompras.Id(IdAlmacen)), 0).ToString()))
     End Function
 
+    ''' <summary>The product's distribution rows with the names that DistribucionUnidades shows (empresa, marca, categoria, linea) and
+    ''' its cantatendida and stockfecha, which the screen stamps on each row.</summary>
     Public Shared Function Listar_compras_orden_detalle_dist_unidades(ByVal IdOrden As Object, ByVal Codigo_Producto As Object) As DataTable
-        Return Datos.Tabla("SELECT idorden, codigo_producto, secuencia, idempresa, codigo_marca, idcategoria, idlinea, cantidad, porcentaje, responsable FROM compras_orden_detalle_dist_unidades " &
-                           "WHERE idorden = @id AND codigo_producto = @p ORDER BY secuencia", "@id", FilasCompras.Id(IdOrden), "@p", CStr(Codigo_Producto))
+        Return Datos.Tabla("SELECT d.idorden, d.codigo_producto, d.secuencia, d.idempresa, e.empresa, d.codigo_marca, m.marca, d.idcategoria, c.categoria, d.idlinea, l.linea, " &
+                           "d.cantidad, d.porcentaje, d.responsable, CAST(0 AS numeric(18,4)) AS cantatendida, 0 AS stockfecha FROM compras_orden_detalle_dist_unidades d " &
+                           "LEFT JOIN empresa e ON e.idempresa = d.idempresa LEFT JOIN marca m ON m.codigo_marca = d.codigo_marca " &
+                           "LEFT JOIN familia_categoria c ON c.idcategoria = d.idcategoria LEFT JOIN familia_linea l ON l.idcategoria = d.idcategoria AND l.idlinea = d.idlinea " &
+                           "WHERE d.idorden = @id AND d.codigo_producto = @p ORDER BY d.secuencia", "@id", FilasCompras.Id(IdOrden), "@p", CStr(Codigo_Producto))
     End Function
 
     Public Shared Function Eliminar_Compras_Orden_Detalle_Dist_Unidades(ByVal IdOrden As Object, ByVal Codigo_Producto As Object) As Boolean

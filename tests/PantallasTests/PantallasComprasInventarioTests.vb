@@ -903,25 +903,24 @@ Public Class PantallasComprasInventarioTests
         End Using
     End Sub
 
-    ''' <summary>Distribución de Unidades shows in Cant. Atendida what the order has attended of the product (the caller's
-    ''' cantidad_atendida, that MostrarPreDist stamps on each row), beside the row's requested Cantidad.</summary>
+    ''' <summary>Distribución de Unidades opens a product's saved distribution row with its company and brand, and shows in Cant. Atendida
+    ''' what the order has attended of the product (the caller's cantidad_atendida), beside the row's requested Cantidad.</summary>
     <Fact>
     Public Sub DistribucionUnidadesMuestraLaCantidadAtendida()
-        Using pantalla As New DistribucionUnidades With {.IdOrden = 0, .codigo_Producto = "1000100001", .CantiOC = 20, .cantidad_atendida = 7, .IdAlmacen = 1}
-            pantalla.Show()
-            ' a distribution row as the grid's rows carry it (MostrarPreDist and Agregar fill these columns)
-            Dim tabla As New DataTable
-            For Each c In {"idorden", "codigo_producto", "secuencia", "idempresa", "empresa", "codigo_marca", "marca", "cantidad", "porcentaje", "responsable",
-                           "cantatendida", "stockfecha", "idcategoria", "categoria", "idlinea", "linea"}
-                tabla.Columns.Add(c, If(c = "cantidad" OrElse c = "cantatendida", GetType(Decimal), GetType(Object)))
-            Next
-            tabla.Rows.Add(0, "1000100001", 1, 1, "EMPRESA", 1, "TELVIZO", 10D, 50D, "PRUEBA", 0D, 0, 1, "ROPA", 1, "PANTALONES")
-            pantalla.TB_DistTRF = tabla
-            GetType(DistribucionUnidades).GetMethod("MostrarPreDist", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pantalla, Nothing)
-            Dim vista = Ctl(pantalla, "gvPrincipal")
-            Assert.Equal(10D, CDec(vista.GetRowCellValue(0, Ctl(pantalla, "GridColumn6"))))
-            Assert.Equal(7D, CDec(vista.GetRowCellValue(0, Ctl(pantalla, "GridColumn3"))))
-        End Using
+        Dim producto = "DU" & (Now.Ticks Mod 100000000).ToString
+        Compra_Orden_BL.Nuevo_Compras_Orden_Detalle_Dist_Unidades(New Compras_Orden_Detalle_Dist_Unidades_BE With {.idorden = 0, .codigo_producto = producto, .secuencia = 1,
+            .idempresa = 1, .codigo_marca = 1, .IDCATEGORIA = 1, .idlinea = 1, .cantidad = 10, .porcentaje = 50, .responsable = "PRUEBA"})
+        Try
+            Using pantalla As New DistribucionUnidades With {.IdOrden = 0, .codigo_Producto = producto, .CantiOC = 20, .cantidad_atendida = 7, .IdAlmacen = 1}
+                pantalla.Show()
+                Dim vista = Ctl(pantalla, "gvPrincipal")
+                Assert.Equal(Ejecutar("SELECT empresa FROM empresa WHERE idempresa = 1"), vista.GetRowCellValue(0, Ctl(pantalla, "GridColumn4")))
+                Assert.Equal(10D, CDec(vista.GetRowCellValue(0, Ctl(pantalla, "GridColumn6"))))
+                Assert.Equal(7D, CDec(vista.GetRowCellValue(0, Ctl(pantalla, "GridColumn3"))))
+            End Using
+        Finally
+            Compra_Orden_BL.Eliminar_Compras_Orden_Detalle_Dist_Unidades(0, producto)
+        End Try
     End Sub
 
 End Class
