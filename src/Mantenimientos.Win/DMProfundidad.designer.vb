@@ -641,7 +641,7 @@ Partial Class DMProfundidad
         Me.cboTemporada.Size = New System.Drawing.Size(186, 22)
         Me.cboTemporada.TabIndex = 244
         Me.cboTemporada.Tabla = Nothing
-        Me.cboTemporada.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Generico
+        Me.cboTemporada.TipoBusqueda = TelviZo.BusinessEntities.General.eBusqueda_Nuevo.Temporadas
         Me.cboTemporada.VerRegistro = False
         Me.cboTemporada.Visible = False
         '

@@ -37,10 +37,10 @@ Public Class BusquedasTests
     End Function
 
     ''' <summary>Finders whose screen names a kind that other screens use for another list (a document finder on
-    ''' Cliente, account finders on Cliente, seasons on Generico, products on Todos): the
+    ''' Cliente, account finders on Cliente, products on Todos): the
     ''' kind stays what its other callers need.</summary>
     Private Shared ReadOnly OtraLista As String() = {"CobranzaDocumento.busDocRef", "LineaContableCuentasEdit.cboCuenta",
-        "DMProfundidad.cboTemporada", "TransformacionesEdit.cboProducto"}
+        "TransformacionesEdit.cboProducto"}
 
     <Fact>
     Public Sub Cada_buscador_lista_con_sus_filtros_y_trae_lo_que_se_lee()
