@@ -61,6 +61,12 @@ namespace SpmInvoiceTests
         [Fact]
         public void CargaLaFacturaTxtYGuardaSusLineas()
         {
+            using (var cn = new SqlConnection(Conexion))
+            {
+                cn.Open();
+                new SqlCommand("DELETE FROM HDocumento WHERE cTipoDocumentoEmisor = '01' AND cNumeroDocumento = 'F001-123'", cn).ExecuteNonQuery();
+            }
+
             DataSet ds = Cargar(out DataSet retorno);
 
             Assert.Equal(2, retorno.Tables.Count); // GuardarDocBD ran to its end
@@ -69,31 +75,13 @@ namespace SpmInvoiceTests
             Assert.Equal(118d, cab["vcImporteTotal"]);
             Assert.Equal(new[] { "CUADERNO A4", "LAPICERO AZUL" }, new[] { ds.Tables[1].Rows[0]["vcDescripcionItem"], ds.Tables[1].Rows[1]["vcDescripcionItem"] });
             using (var cn = new SqlConnection(Conexion))
-            using (var cmd = new SqlCommand("SELECT COUNT(*) FROM DDocumento WHERE cTipoDocumentoEmisor = @tipo AND cNumeroDocumento = @numero", cn))
+            // The header is stored, with its file name and total, and its two lines refer to it.
+            using (var cmd = new SqlCommand("SELECT h.vcNomArchivo, h.vcImporteTotal, (SELECT COUNT(*) FROM DDocumento d WHERE d.cTipoDocumentoEmisor = @tipo AND d.cNumeroDocumento = @numero) AS lineas, " +
+                "(SELECT COUNT(*) FROM DDocumento d WHERE d.IDDocumento = h.IDDocumento) AS suyas " +
+                "FROM HDocumento h WHERE h.cTipoDocumentoEmisor = @tipo AND h.cNumeroDocumento = @numero", cn))
             {
                 cmd.Parameters.AddWithValue("@tipo", "01");
                 cmd.Parameters.AddWithValue("@numero", "F001-123");
-                cn.Open();
-                Assert.Equal(2, Convert.ToInt32(cmd.ExecuteScalar()));
-            }
-        }
-
-        [Fact]
-        public void CargaLaFacturaTxtGuardaSuCabeceraConSusLineas()
-        {
-            using (var cn = new SqlConnection(Conexion))
-            {
-                cn.Open();
-                new SqlCommand("DELETE FROM HDocumento WHERE cTipoDocumentoEmisor = '01' AND cNumeroDocumento = 'F001-123'", cn).ExecuteNonQuery();
-            }
-
-            Cargar(out DataSet retorno);
-
-            Assert.Equal(2, retorno.Tables.Count);
-            using (var cn = new SqlConnection(Conexion))
-            using (var cmd = new SqlCommand("SELECT h.vcNomArchivo, h.vcImporteTotal, (SELECT COUNT(*) FROM DDocumento d WHERE d.IDDocumento = h.IDDocumento) AS lineas " +
-                "FROM HDocumento h WHERE h.cTipoDocumentoEmisor = '01' AND h.cNumeroDocumento = 'F001-123'", cn))
-            {
                 cn.Open();
                 using (var dr = cmd.ExecuteReader())
                 {
@@ -101,6 +89,7 @@ namespace SpmInvoiceTests
                     Assert.Equal(Nombre, dr["vcNomArchivo"]);
                     Assert.Equal(118d, Convert.ToDouble(dr["vcImporteTotal"], System.Globalization.CultureInfo.InvariantCulture));
                     Assert.Equal(2, Convert.ToInt32(dr["lineas"]));
+                    Assert.Equal(2, Convert.ToInt32(dr["suyas"]));
                 }
             }
         }
