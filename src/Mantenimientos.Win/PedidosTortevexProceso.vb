@@ -187,6 +187,7 @@ Public Class PedidosTortevexProceso
         ' The & "" turns Nothing into an empty string before quotes are doubled for Select.
         Dim sucursalFiltro As String = (sucursal & "").Replace("'", "''")
 
+        be.IDLOCAL = 0
         For Each filaEncontrada As DataRow In TBSucursales.Select("codigo='" & sucursalFiltro & "'")
             be.IDLOCAL = filaEncontrada("idlocal")
         Next

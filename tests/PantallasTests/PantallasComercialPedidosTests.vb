@@ -244,17 +244,20 @@ Public Class PantallasComercialPedidosTests
             tb.Rows.Add("002", "A1", "1000100001", 2D, 50D, 59D, 100D)
             tb.Rows.Add("002", "A2", "1000100002", 1D, 50D, 59D, 50D)
             tb.Rows.Add("002", "A3", "2000100001", 3D, 50D, 59D, 150D)
+            tb.Rows.Add("999", "A1", "1000100001", 1D, 50D, 59D, 50D)   ' a store with no delivery place of the customer
             pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
             Ctl(pantalla, "cbFormaPago").EditValue = "001"
             Ctl(pantalla, "cbAlmacen").EditValue = 1
             Ctl(pantalla, "txtOrdenCliente").EditValue = orden
             pantalla.grabar()
         End Using
-        Dim id = Ejecutar("SELECT idpedido FROM pedido WHERE orden_cliente = @o", "@o", orden), guia = 0
+        Dim id = Ejecutar("SELECT idpedido FROM pedido WHERE orden_cliente = @o ORDER BY idpedido", "@o", orden), guia = 0
         Try
             Assert.NotNull(id)
-            ' The order is the store's (Tortevex's store 002 is its second delivery place) and carries the three lines.
+            ' The order is the store's (Tortevex's store 002 is its second delivery place) and carries the three lines;
+            ' store 999's order has no delivery place (it kept 002's).
             Assert.Equal(2, CInt(Ejecutar("SELECT idlocal FROM pedido WHERE idpedido = @p", "@p", id)))
+            Assert.Equal(0, CInt(Ejecutar("SELECT idlocal FROM pedido WHERE orden_cliente = @o AND idpedido <> @p", "@o", orden, "@p", id)))
             Assert.Equal(3, CInt(Ejecutar("SELECT COUNT(*) FROM pedido_detalle WHERE idpedido = @p", "@p", id)))
             ' Each line keeps its total with the order's IGV (100 + 18 ...; it stayed 0.00), as the order's 354.00.
             Assert.Equal(354D, CDec(Ejecutar("SELECT SUM(importe_total) FROM pedido_detalle WHERE idpedido = @p", "@p", id)))
