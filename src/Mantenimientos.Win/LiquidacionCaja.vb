@@ -131,15 +131,16 @@ Public Class LiquidacionCaja
 
             '*----------FIN DE ELIMINAR MOVIMIENTOS DE CAJA Y BANCOS
 
-            Movimiento_Cuenta_Banco_BL.Elimina(codigo_banco, cuenta_banco, idmovimiento, idvoucher)
-            ' The cheque movement is removed with voucher 0. Both movements are removed before the
-            ' settlement is annulled, and nothing here restores them if anulaLiquidacionCaja
-            ' returns False.
-            Movimiento_Cuenta_Banco_BL.Elimina(codigo_banco_cheques, cuenta_banco_cheques, idmovimiento_cheques, 0)
             res = OrdenDistribucion_BL.anulaLiquidacionCaja(GridView1.GetFocusedRowCellValue("iddistribucion"), GridView1.GetFocusedRowCellValue("idauditoria"))
             If res Then
+                ' The movements are removed only once the settlement is annulled; the cheque
+                ' movement is removed with voucher 0.
+                Movimiento_Cuenta_Banco_BL.Elimina(codigo_banco, cuenta_banco, idmovimiento, idvoucher)
+                Movimiento_Cuenta_Banco_BL.Elimina(codigo_banco_cheques, cuenta_banco_cheques, idmovimiento_cheques, 0)
                 AlertControl1.Show(Me, "Éxito", "Se Elimino la liquidacion con exito.", "", My.Resources.accept)
                 actualizar()
+            Else
+                AlertControl1.Show(Me, "Denegado", "No se pudo anular la liquidacion.", "", My.Resources.problema)
             End If
         Else
             AlertControl1.Show(Me, "Denegado", "Debe seleccionar una OD.", "", My.Resources.problema)

@@ -325,6 +325,24 @@ Public Class PantallasDistribucionTests
         End Try
     End Sub
 
+    ''' <summary>Liquidación de Caja (114), Anular on a liquidation that treasury has closed: the order stays liquidated and the screen says
+    ''' so (it said nothing, having removed the liquidation's bank movements first).</summary>
+    <Fact>
+    Public Sub Liquidacion_cerrada_por_tesoreria_no_se_anula_y_lo_dice()
+        Dim od = OrdenDistribucion_BL.nuevo(New OrdenDistribucion_BE With {.Idvendedor = 3, .Observacion = "RUTA CERRADA"})
+        Ejecutar("UPDATE orden_distribucion SET flag_liquidado = 'S', fecha_liquidacion = @f, flag_tesoreria = 'S' WHERE iddistribucion = @od", "@f", Today, "@od", od)
+        Dim antes = Application.OpenForms.Cast(Of Form).ToList()
+        Using pantalla As New LiquidacionCaja
+            pantalla.Show()
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
+            Dim vista = Ctl(pantalla, "GridView1")
+            vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "iddistribucion")) = od)
+            Ctl(pantalla, "btnAnular").PerformClick()
+            Assert.Contains("No se pudo anular la liquidacion.", Application.OpenForms.Cast(Of Form).Except(antes).Where(Function(f) f.Text = "Denegado").Select(Function(f) f.Controls.OfType(Of Label).First().Text))
+        End Using
+        Assert.Equal("S", CStr(Ejecutar("SELECT flag_liquidado FROM orden_distribucion WHERE iddistribucion = @od", "@od", od)))
+    End Sub
+
     ''' <summary>Distribución: Grabar on a new distribution order (OrdenDistribucionEdit) with no seller chosen is refused and writes no
     ''' order.</summary>
     <Fact>
