@@ -114,7 +114,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
 
                                 ds.Tables(0).AcceptChanges()
 
-                                Dim Rpt As Object
+                                Dim Rpt As Object = New Reportes.Win.Rpt_Canje_Letra_x_Cobrar
 
                                 rpt.SqlConnection1.ConnectionString = TelviZo.BusinessEntities.General.Conexion
                                 rpt.DataSource = ds
@@ -313,7 +313,7 @@ Partial Public Class Tran_Documento_Letra_X_Cobrar_Edit
                         ' report has no pending changes.
                         ds.Tables(0).AcceptChanges()
 
-                        Dim Rpt As Object
+                        Dim Rpt As Object = New Reportes.Win.Rpt_Canje_Letra_x_Cobrar
 
                         Rpt.SqlConnection1.ConnectionString = TelviZo.BusinessEntities.General.Conexion
                         RPt.DataSource = ds

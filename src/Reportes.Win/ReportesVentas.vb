@@ -19,6 +19,21 @@ Public Class Rpt_Letra_x_Cobrar
     End Sub
 End Class
 
+''' <summary>The documents exchanged and the letters that replace them, with the project (lbObra) and the voucher summary (XrSubreport1).</summary>
+Public Class Rpt_Canje_Letra_x_Cobrar
+    Inherits ReporteBase
+    Public lbProyecto As New XRLabel With {.Name = "lbProyecto", .Text = "Proyecto:"}
+    Public lbObra As New XRLabel With {.Name = "lbObra"}
+    Public XrSubreport1 As New XRSubreport With {.Name = "XrSubreport1"}
+    Public Sub New()
+        Disenar("Canje de letras por cobrar", "empresa,ruc,fecha,cliente,cliente_ruc,cliente_direccion,cliente_telefono,moneda,tipo_cambio,total,glosa", "documento_letra,fecha_det,glosa_det,documento_det,importe_soles,importe_dolares")
+        Agregar(ReportHeader, lbProyecto, 0, 200)
+        lbObra.DataBindings.Add("Text", Nothing, "proyecto")
+        Agregar(ReportHeader, lbObra, 200, Ancho - 200, True)
+        Agregar(ReportFooter, XrSubreport1, 0, Ancho)
+    End Sub
+End Class
+
 Public Class RptPercepcion
     Inherits ReporteBase
     Public Sub New()

@@ -707,6 +707,27 @@ Public Class PantallasFinanzasTests
                                        "@v", idv, "@d", Documento_BL.Obtener_Codigo_Documento("flag_letraxcobrar"))))
     End Sub
 
+    ''' <summary>Letras x Cobrar (307): Imprimir accepted as it opens (not the letters' print) previews the documents and the letters of the
+    ''' credit (it had no report and showed the error alert).</summary>
+    <Fact>
+    Public Sub CreditoSeImprimeConSusDocumentosYLetras()
+        Dim id = CreditoDeUnaLetra(VentaAlCredito(40D, 15), "CREDITO IMPRESO", 69)
+        Using F As New Tran_Documento_Letra_X_Cobrar_Edit With {.Id_Registro = id, .Padre = New Tran_Documento_Letra_X_Cobrar}, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each d In Application.OpenForms.OfType(Of Tran_Documento_Letra_X_Cobrar_Imprimir).ToList()
+                                       d.Grabar()
+                                   Next
+                               End Sub
+            F.Show()
+            t.Start()
+            F.Imprimir()
+            t.Stop()
+            Dim vista = Application.OpenForms.Cast(Of Form).Single(Function(v) v.Text = "Canje de letras por cobrar")
+            Assert.Contains("LETRA(S)", vista.Controls.OfType(Of TextBox).Single().Text)
+            vista.Close()
+        End Using
+    End Sub
+
     ''' <summary>Letras x Cobrar (307): a credit is locked ("Letra(s) con movimiento(s)") by a collection of one of its letters, not by one of the
     ''' document that shares its id.</summary>
     <Fact>
