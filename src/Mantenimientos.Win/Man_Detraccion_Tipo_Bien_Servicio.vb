@@ -42,10 +42,10 @@ Public Class Man_Detraccion_Tipo_Bien_Servicio
         Try
             ' Visibility 0 is BarItemVisibility.Always and 1 is Never, so each button shows only
             ' when the user has that access on this program.
-            Me.btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.DETRACCION_TIPO_OPERACION, Definiciones.eTipoAcceso.Agregar), 0, 1)
-            Me.btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.DETRACCION_TIPO_OPERACION, Definiciones.eTipoAcceso.Editar), 0, 1)
-            Me.btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.DETRACCION_TIPO_OPERACION, Definiciones.eTipoAcceso.Exportar), 0, 1)
-            Me.btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.DETRACCION_TIPO_OPERACION, Definiciones.eTipoAcceso.Auditoria), 0, 1)
+            Me.btnNuevo.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Man_Tipo_Bien_Servicio_Tesoreria, Definiciones.eTipoAcceso.Agregar), 0, 1)
+            Me.btnEditar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Man_Tipo_Bien_Servicio_Tesoreria, Definiciones.eTipoAcceso.Editar), 0, 1)
+            Me.btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Man_Tipo_Bien_Servicio_Tesoreria, Definiciones.eTipoAcceso.Exportar), 0, 1)
+            Me.btnAuditoria.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.Man_Tipo_Bien_Servicio_Tesoreria, Definiciones.eTipoAcceso.Auditoria), 0, 1)
         Catch ex As Exception
             AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", ex.Message, My.Resources.problema)
         End Try

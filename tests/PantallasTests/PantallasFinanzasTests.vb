@@ -41,6 +41,25 @@ Public Class PantallasFinanzasTests
         Assert.Equal(-387.9D, CDec(Documento_Transaccion_BL.traerTiposNC(Nothing, Nothing, "a.idtransaccion=" & nota.IdTransaccion).Rows(0)("importe_total_soles")))
     End Sub
 
+    ''' <summary>Detracciones (296): a user who may add goods and services types (Man Tipo Bien Servicio Tesoreria, the program its editor
+    ''' checks) gets Nuevo, and no Exportar without that right (the list followed the rights of the operation types).</summary>
+    <Fact>
+    Public Sub DetraccionesSigueLosPermisosDeSusTiposDeBienOServicio()
+        General.TB_Acceso = New DataTable
+        General.TB_Acceso.Columns.Add("codigo", GetType(Integer))
+        General.TB_Acceso.Columns.Add("tipo_acceso", GetType(Integer))
+        General.TB_Acceso.Rows.Add(General.ePrograma.Man_Tipo_Bien_Servicio_Tesoreria, eTipoAcceso.Agregar)
+        Try
+            Using lista As New Man_Detraccion_Tipo_Bien_Servicio
+                lista.Show()
+                Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, Ctl(lista, "btnNuevo").Visibility)
+                Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, Ctl(lista, "btnExportar").Visibility)
+            End Using
+        Finally
+            General.TB_Acceso = Nothing
+        End Try
+    End Sub
+
     ''' <summary>Estado de Cuentas x Cobrar (298, its menu row): a credit note (003) reads as a credit, amounts and balance, so the customer's
     ''' balance nets its invoice less its note.</summary>
     <Fact>
