@@ -52,11 +52,11 @@ Public Class Man_Feriado
 
             ' IIf yields 0 or 1, which map to BarItemVisibility.Always and Never. The enum
             ' comparison in Editar depends on this mapping.
-            btnNuevo.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(BusinessEntities.General.ePrograma.Man_TC, BusinessEntities.Definiciones.eTipoAcceso.Nuevo), 0, 1)
-            btnEditar.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(BusinessEntities.General.ePrograma.Man_TC, BusinessEntities.Definiciones.eTipoAcceso.Editar), 0, 1)
-            btnEliminar.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(BusinessEntities.General.ePrograma.Man_TC, BusinessEntities.Definiciones.eTipoAcceso.Eliminar), 0, 1)
-            btnExportar.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(BusinessEntities.General.ePrograma.Man_TC, BusinessEntities.Definiciones.eTipoAcceso.Exportar), 0, 1)
-            btnAuditoria.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(BusinessEntities.General.ePrograma.Man_TC, BusinessEntities.Definiciones.eTipoAcceso.VerAuditoria), 0, 1)
+            btnNuevo.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(BusinessEntities.General.ePrograma.MantFeriados, BusinessEntities.Definiciones.eTipoAcceso.Nuevo), 0, 1)
+            btnEditar.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(BusinessEntities.General.ePrograma.MantFeriados, BusinessEntities.Definiciones.eTipoAcceso.Editar), 0, 1)
+            btnEliminar.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(BusinessEntities.General.ePrograma.MantFeriados, BusinessEntities.Definiciones.eTipoAcceso.Eliminar), 0, 1)
+            btnExportar.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(BusinessEntities.General.ePrograma.MantFeriados, BusinessEntities.Definiciones.eTipoAcceso.Exportar), 0, 1)
+            btnAuditoria.Visibility = IIf(BusinessLogic.UsuarioBL.EsAccesible(BusinessEntities.General.ePrograma.MantFeriados, BusinessEntities.Definiciones.eTipoAcceso.VerAuditoria), 0, 1)
 
         Catch ex As Exception
             ' If the permission check fails, the buttons keep their designer default of Always.

@@ -178,6 +178,25 @@ Public Class PantallasGTests
         End Try
     End Sub
 
+    ''' <summary>Feriados (354): a user who may add holidays (MantFeriados, the program its editor checks) gets Nuevo, and no Eliminar
+    ''' without that right (the list followed the rights of Man TC).</summary>
+    <Fact>
+    Public Sub FeriadosSigueLosPermisosDeFeriados()
+        General.TB_Acceso = New DataTable
+        General.TB_Acceso.Columns.Add("codigo", GetType(Integer))
+        General.TB_Acceso.Columns.Add("tipo_acceso", GetType(Integer))
+        General.TB_Acceso.Rows.Add(General.ePrograma.MantFeriados, eTipoAcceso.Nuevo)
+        Try
+            Using lista As New Man_Feriado
+                lista.Show()
+                Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, Ctl(lista, "btnNuevo").Visibility)
+                Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, Ctl(lista, "btnEliminar").Visibility)
+            End Using
+        Finally
+            General.TB_Acceso = Nothing
+        End Try
+    End Sub
+
     ''' <summary>A right ticked and saved under (TODOS) on the ADMINISTRADOR grant keeps its all-programs line (program 0, type 0).</summary>
     <Fact>
     Public Sub Man_Erp_Acceso_EditConservaLaLineaDeTodosLosProgramas()
