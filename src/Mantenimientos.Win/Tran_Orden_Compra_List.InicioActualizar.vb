@@ -166,10 +166,6 @@ Partial Public Class Tran_Orden_Compra_List
             End If
             If Me.chkFiltrarAnulados.EditValue Then
                 filtro_flag_atendidos = filtro_flag_atendidos & IIf(filtro_flag_atendidos = "", "", " and ") & "a.codigo_estado<>'05'"
-            Else
-                ' When the voided-orders box is unchecked, the filter built so far is cleared, so
-                ' the completed-status condition from above does not survive into the query.
-                filtro_flag_atendidos = ""
             End If
             ' Single quotes in usuario_id are doubled so the value stays inside its SQL string
             ' literal.

@@ -132,6 +132,28 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
+    ''' <summary>A supplier's orders (Tran_Orden_Compra_List, as the packing list opens it) with Ocultar Atendidos ticked and Ocultar Anulados
+    ''' not: the attended order (10) is hidden and the pending one listed (the attended filter was dropped, so all the supplier's orders showed).</summary>
+    <Fact>
+    Public Sub OrdenesDelProveedorOcultanLasAtendidas()
+        Dim nueva = Function() Compra_Orden_BL.Nuevo(New Compra_Orden_BE With {.IdPersona = 2, .Fecha_Emision = Today, .Fecha_Entrega = Today, .Codigo_Moneda = "01",
+            .Tipo_Cambio = 3.75D, .Local_Exterior = "L", .Detalles = New List(Of Compra_Orden_BE.DetalleBE) From {New Compra_Orden_BE.DetalleBE With {
+                .Codigo_Producto = "1000100001", .Descripcion_Articulo = "JEAN CLASICO AZUL 30", .Cantidad = 1, .Precio_Unitario = 25, .Precio_Total = 25, .Codigo_UniMed = "01", .idalmacen = 1}}}, Nothing, Nothing)
+        Dim atendida = nueva(), pendiente = nueva()
+        Assert.True(Compra_Orden_BL.cambiaEstadoOC(atendida, 0, "10", "ATENDIDO", ""))
+        General.TB_Estados = Estado_BL.Listar_Todos()
+        Using pantalla As New Tran_Orden_Compra_List With {.IdProveedor = 2}
+            pantalla.Show()
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
+            Ctl(pantalla, "chkFiltarAtendidos").EditValue = True
+            pantalla.Actualizar()
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
+            Dim tb = DirectCast(Ctl(pantalla, "GridControl2").DataSource, DataTable)
+            Assert.Empty(tb.Select("idorden=" & atendida))
+            Assert.Single(tb.Select("idorden=" & pendiente))
+        End Using
+    End Sub
+
     ''' <summary>Solicitudes > Nuevo with two picked products: the lines keep their purchase code, and the request Grabar saves
     ''' (no state given) is listed among the pending ones with both lines.</summary>
     <Fact>
