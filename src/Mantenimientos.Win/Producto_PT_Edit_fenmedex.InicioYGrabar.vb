@@ -154,6 +154,7 @@ Partial Public Class Producto_PT_Edit_fenmedex
             BE.Flag_Inafecto = "N"
             BE.Flag_Percepcion = "N"
             BE.Flag_planificacion = "N"
+            BE.Flag_maquinaria = chkMaquinaria.EditValue
             BE.Flag_No_Kardex = "N"
             BE.Flag_Padre = "S"
             BE.Tipo_Producto = 0

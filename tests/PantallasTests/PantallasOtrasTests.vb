@@ -105,7 +105,7 @@ Public Class PantallasOtrasTests
 
     ''' <summary>The product editors of Mestizo (ProductoEdit_Exit) and Fenmedex (Producto_PT_Edit_fenmedex) save a new product with an
     ''' item of the characteristic their finder requires, Modelo (MODELOS) and Grupo (COORDINADO): those finders listed nothing,
-    ''' and the Fenmedex product did not keep the Grupo it requires.</summary>
+    ''' and the Fenmedex product did not keep the Grupo it requires. The Fenmedex product keeps its ticked Requiere Maquinaria (it was dropped).</summary>
     <Fact>
     Public Sub EditoresDeOtrasCredencialesGrabanConElItemQueExigen()
         Dim sufijo = (DateTime.Now.Ticks Mod 100000).ToString(), exit_ = "EX" & sufijo, fen = "FX" & sufijo
@@ -126,11 +126,13 @@ Public Class PantallasOtrasTests
                 Ctl(pantalla, "cboCoordinado").Codigo = primero("COORDINADO")
                 Ctl(pantalla, "txtPadre").EditValue = fen
                 Ctl(pantalla, "txtProducto").EditValue = "POLO FENMEDEX"
+                Ctl(pantalla, "chkMaquinaria").EditValue = "S"
                 pantalla.Grabar()
             End Using
             Assert.Equal(primero("MODELOS"), Ejecutar("SELECT x.iditem FROM producto_caracteristica x JOIN caracteristica c ON c.idcaracteristica = x.idcaracteristica " &
                                                       "WHERE x.codigo_producto = @c AND c.identificador = 'MODELOS'", "@c", exit_).ToString())
             Assert.Equal("POLO FENMEDEX", Ejecutar("SELECT producto FROM producto WHERE codigo_producto = @c", "@c", fen))
+            Assert.Equal("S", Ejecutar("SELECT flag_maquinaria FROM producto WHERE codigo_producto = @c", "@c", fen))
             Assert.Equal(primero("COORDINADO"), Ejecutar("SELECT x.iditem FROM producto_caracteristica x JOIN caracteristica c ON c.idcaracteristica = x.idcaracteristica " &
                                                          "WHERE x.codigo_producto = @c AND c.identificador = 'COORDINADO'", "@c", fen).ToString())
         Finally
