@@ -126,10 +126,10 @@ Public Class LiquidiacionConsignaciones
             Dim det As New Kardex_BE.DetalleBE
             Dim col_det As New List(Of Kardex_BE.DetalleBE)
             Dim almacen As Integer = 0
-            For Each row1 As DataRow In TBDet.Select("ok='" & True & "'")
+            For Each row1 As DataRow In TBDet.Select("ok='" & True & "'", "idalmacen")
                 For Each row As DataRow In TBDet.Select("ok='" & True & "' and idalmacen=" & row1("idalmacen"))
-                    ' almacen holds the warehouse built in the current outer pass, so the rest of
-                    ' its rows are skipped once its entry exists.
+                    ' The outer rows come sorted by warehouse, so almacen holds the last warehouse
+                    ' built and the rest of its rows are skipped once its entry exists.
                     If almacen = row("idalmacen") Then
                         Continue For
                     End If

@@ -243,6 +243,33 @@ Public Class PantallasConsignacionTests
         End Try
     End Sub
 
+    ''' <summary>Liquidación de Consignaciones (25): consignments out of warehouses 1, 2 and 1 again, all ticked with 1 Por Devolver: Genera Devolución
+    ''' makes one return for each warehouse, 2 into warehouse 1 and 1 into 2 (warehouse 1's was made twice).</summary>
+    <Fact>
+    Public Sub Devolucion_de_consignaciones_de_dos_almacenes_hace_una_por_almacen()
+        Dim ids = {ConsignacionDeTresCajas(), Consignacion("6000100001", 3, 15, 0, 38.14D, 6.86D, Nothing, almacen:=2), ConsignacionDeTresCajas()}
+        Dim desde = CInt(Ejecutar("SELECT MAX(idkardex) FROM kardex"))
+        Dim devoluciones = Function(campos As String) CStr(Ejecutar("SELECT string_agg(" & campos & ", ';' ORDER BY k.idalmacen) FROM kardex k WHERE k.idkardex > @k AND k.codigo_documento = '007' " &
+                                                                  "AND k.idpersona = 15 AND k.flag_consignacion = 'S'", "@k", desde) & "")
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim liquidacion = LiquidacionDelCliente(principal), vista = Ctl(liquidacion, "gvLiquidacion")
+                For Each k In ids
+                    Enfocar(vista, k)
+                    MarcarEnfocada(liquidacion)
+                    vista.SetFocusedRowCellValue("por_devolver", 1D)
+                Next
+                Confirmando(Sub() Ctl(liquidacion, "btnDevolucion").PerformClick())
+                Terminado(Ctl(liquidacion, "BackgroundWorker1"))
+            End Using
+            Assert.Equal("1 2;2 1", devoluciones("k.idalmacen || ' ' || (SELECT CAST(SUM(d.cantidad) AS int) FROM detalle_kardex d WHERE d.idkardex = k.idkardex)"))
+        Finally
+            For Each d In devoluciones("CAST(k.idkardex AS varchar)").Split({";"c}, StringSplitOptions.RemoveEmptyEntries) : Kardex_BL.Anula(CInt(d), 0) : Next
+            For Each k In ids : Kardex_BL.Anula(k, 0) : Next
+        End Try
+    End Sub
+
     ''' <summary>Control de Muestras (274, its menu row): a consignment of 3 and its return of 1 made with Genera Devolución in Liquidación de
     ''' Consignaciones (25); Ver Detalle on the product's row, customer and warehouse entered, Actualizar lists both with no Error, the exit
     ''' and then the return, the customer holding 1 less after it (SALDO).</summary>
@@ -406,13 +433,14 @@ Public Class PantallasConsignacionTests
     End Function
 
     ''' <summary>A consignment to customer 15 of one line, as 36 saves it; flag: its prices without IGV (S) or with it (N); otra: the units of a
-    ''' second line of the same product and price, after it (its amounts pro rata); costo: the unit cost in soles its goods go out at (in dollars at its rate, 3.5).</summary>
+    ''' second line of the same product and price, after it (its amounts pro rata); costo: the unit cost in soles its goods go out at (in dollars at its rate, 3.5);
+    ''' almacen: the warehouse it goes out of.</summary>
     Private Shared Function Consignacion(producto As String, cantidad As Decimal, precio As Decimal, descuento As Decimal, subtotal As Decimal, impuesto As Decimal, flag As String,
-                                         Optional otra As Decimal = 0, Optional costo As Decimal = 0) As Integer
+                                         Optional otra As Decimal = 0, Optional costo As Decimal = 0, Optional almacen As Integer = 1) As Integer
         Dim linea = Function(c As Decimal) New Kardex_BE.DetalleBE With {.Codigo_Producto = producto, .Codigo_UniMed = "01", .Glosa_detalle = "", .Partida = "", .Cantidad = c,
             .Precio_Unitario = precio, .Porc_descuento = descuento, .Importe_subtotal = subtotal * c / cantidad, .Importe_impuesto = impuesto * c / cantidad, .Importe_total = (subtotal + impuesto) * c / cantidad,
             .Costo_Movimiento = costo * c, .Costo_MovimientoD = costo * c / 3.5D}
-        Return Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = 1, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
+        Return Kardex_BL.NuevaConsignacion(New Kardex_BE With {.IdAlmacen = almacen, .IdMovimiento = 7, .Codigo_Documento = "008", .Fecha = Now, .Codigo_Moneda = "01",
             .Tipo_Cambio_Almacen = 3.5D, .Tipo_Persona = 1, .IdPersona = 15, .Codigo_forpag = "001", .flag_precio_imponible = flag,
             .Detalles = {linea(cantidad), linea(otra)}.Where(Function(d) d.Cantidad > 0).ToList()})
     End Function
