@@ -348,7 +348,8 @@ Public Class ReposicionesImportar2
             idAlmacenLocal = ReposicionesLocal_BL.Obtener_AlmacenXCodigo(Local)
             For Each item In Productos
                 resultado = Almacen_BL.ConsultarStockPorAlmacenPorCodigo(idAlmacenLocal, item)
-                Dim filasSku As DataRow() = DataTableTest.Select("sku='" & item & "'")
+                ' The store's stock goes only to the rows it is the origin of.
+                Dim filasSku As DataRow() = DataTableTest.Select("sku='" & item & "' and local_origen='" & Local & "'")
                 For Each dr In filasSku
                     If resultado <= 0 Then
                         dr("stock") = 0

@@ -372,6 +372,20 @@ Public Class PantallasInventarioReposicionTests
         Assert.Equal("2 1 3 12 10", Reposicion(3, p))
     End Sub
 
+    ''' <summary>Importar Reposiciones, type 1: a sheet asking p for the store 001 from the CD (12, it has 10) and from another store (5, it has none)
+    ''' assigns each row its own origin's stock: 10 and 0 (the other store's empty stock, shared out last, left both rows 0).</summary>
+    <Fact>
+    Public Sub ImportarReposicionesDeDosOrigenesAsignaElStockDeCadaUno()
+        Dim p = Producto(Today.AddDays(-1)), origen = "I" & (Now.Ticks Mod 100000000)
+        Ejecutar("INSERT INTO reposicion_local (codigo, local, abreviado, idalmacen, idempresa, idsucursal) VALUES (@c, @c, @c, 2, 1, 1)", "@c", origen)
+        Try
+            Assert.Equal("2 2 1 12 10;2 2 1 5 0", String.Join(";", Reposicion(1, p, OtroOrigen:=origen).Split(";"c).OrderBy(Function(l) l)))
+        Finally
+            Ejecutar("DELETE FROM reposicion_local WHERE codigo = @c", "@c", origen)
+        End Try
+    End Sub
+
+
     ''' <summary>Transferencias (263), Nuevo, type 1: a sheet of its template (Local Origen, Local Destino, sku, cantidad, caja, trf. origen)
     ''' asking 12 of a product the CD has 10 of gives a transfer for the store with 10 assigned (the import gave no local_destino, trf_origen
     ''' nor idcategoria, so nothing was written).</summary>
