@@ -204,8 +204,8 @@ Public Class NivelesStockTienda
     End Sub
 
     Public Sub recalcular()
-        ' Ignores the request while a recalculation is still running.
-        If BackgroundWorker1.IsBusy = True Then
+        ' Ignores the request while a recalculation or a query is still running.
+        If BackgroundWorker1.IsBusy = True Or hiloDatos.IsBusy = True Then
             Exit Sub
         End If
         If Util.confirmacion("Pregunta", "¿Esta seguro de recalcular todos los códigos?") Then

@@ -385,6 +385,32 @@ Public Class PantallasInventarioReposicionTests
         End Try
     End Sub
 
+    ''' <summary>Niveles Stock por tienda (252): Recalcular while its query still runs starts no recalculation, and the query ends filling the grid
+    ''' (Sí to it started one, whose end started the busy query again, which threw).</summary>
+    <Fact>
+    Public Sub NivelesStockTiendaNoRecalculaMientrasConsulta()
+        Using pantalla As New NivelesStockTienda, espera As New Threading.ManualResetEvent(False), t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   ' Sí to the confirmation (Util.confirmacion).
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                       f.DialogResult = DialogResult.Yes
+                                   Next
+                               End Sub
+            pantalla.Show()
+            Dim consulta As System.ComponentModel.BackgroundWorker = Ctl(pantalla, "hiloDatos"), recalculo As System.ComponentModel.BackgroundWorker = Ctl(pantalla, "BackgroundWorker1")
+            AddHandler consulta.DoWork, Sub() espera.WaitOne()   ' a query that takes its time
+            Ctl(pantalla, "cboMarcas").EditValue = "1"
+            pantalla.actualizar()
+            t.Start()
+            pantalla.recalcular()
+            Dim recalculando = recalculo.IsBusy
+            Terminado(recalculo)
+            espera.Set()
+            Terminado(consulta)
+            Assert.False(recalculando)
+            Assert.NotNull(Ctl(pantalla, "gcPrincipal").DataSource)
+        End Using
+    End Sub
 
     ''' <summary>Transferencias (263), Nuevo, type 1: a sheet of its template (Local Origen, Local Destino, sku, cantidad, caja, trf. origen)
     ''' asking 12 of a product the CD has 10 of gives a transfer for the store with 10 assigned (the import gave no local_destino, trf_origen
