@@ -40,7 +40,7 @@ Partial Public Class Tran_Requerimiento_Kardex
                         End If
                     Next
                     ' Tran_Requerimiento_Kardex_Edit is opened only when all seven ids (locals,
-                    ' warehouses, interface, replenishment type and customer) are zero.
+                    ' warehouses, interface, replenishment type and customer) are zero, else the TRF editor.
                     If CInt(GridView1.GetFocusedRowCellValue("idlocal_origen")) = 0 And _
                         CInt(GridView1.GetFocusedRowCellValue("idlocal_destino")) = 0 And _
                         CInt(GridView1.GetFocusedRowCellValue("idalmacen_origen")) = 0 And _
@@ -56,7 +56,7 @@ Partial Public Class Tran_Requerimiento_Kardex
                         frmP.MdiParent = Me.MdiParent
                         frmP.Show()
                     Else
-                        Dim frmP
+                        Dim frmP As New Tran_Requerimiento_Kardex_Edit_TRF
 
                         frmP.Id_Registro = GridView1.GetFocusedRowCellValue("idrequerimiento")
 
@@ -93,7 +93,7 @@ Partial Public Class Tran_Requerimiento_Kardex
                         frmP.MdiParent = Me.MdiParent
                         frmP.Show()
                     Else
-                        Dim frmP
+                        Dim frmP As New Tran_Requerimiento_Kardex_Edit_TRF
 
                         frmP.Id_Registro = GridView2.GetFocusedRowCellValue("idrequerimiento")
 

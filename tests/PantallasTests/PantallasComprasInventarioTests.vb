@@ -251,6 +251,28 @@ Public Class PantallasComprasInventarioTests
                      CInt(Ejecutar("SELECT numero_actual FROM documento_serie WHERE codigo_documento = 'RQ' AND numero_serie = 1")))
     End Sub
 
+    ''' <summary>Requerimientos (215, its menu row): Editar on a pending requirement between warehouses opens it in the transfer editor
+    ''' (Tran_Requerimiento_Kardex_Edit_TRF); none opened and the error went unhandled.</summary>
+    <Fact>
+    Public Sub RequerimientoEntreAlmacenesSeEditaEnElEditorDeTransferencias()
+        Dim id = Requerimiento_Kardex_BL.Nuevo(New Requerimiento_Kardex_BE With {.IdAlmacen = 1, .Codigo_Documento = "RQ", .Area_Trabajo = "LOGISTICA", .Obs = "ENTRE ALMACENES",
+            .IdAlmacen_origen = 1, .IdAlmacen_destino = 2, .Detalles = New List(Of Requerimiento_Kardex_BE.DetalleBE)({New Requerimiento_Kardex_BE.DetalleBE With {.Codigo_Producto = "1000100001", .Cantidad = 2}})})
+        General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
+        Try
+            Using principal As New Principal
+                principal.Show()
+                Dim lista As Tran_Requerimiento_Kardex = principal.Abrir(Menu_BL.Listar().First(Function(m) m.Formulario = "Tran_Requerimiento_Kardex"))
+                Terminado(Ctl(lista, "BackgroundWorker1"))
+                Dim vista = Ctl(lista, "GridView1")
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idrequerimiento")) = id)
+                lista.Editar()
+                Assert.IsType(Of Tran_Requerimiento_Kardex_Edit_TRF)(Application.OpenForms.Cast(Of Form).Single(Function(f) CStr(f.Tag) = "REQUERIMIENTO-KARDEX-" & id))
+            End Using
+        Finally
+            Ejecutar("UPDATE requerimiento_kardex SET codigo_estado = '05' WHERE idrequerimiento = @i", "@i", id)
+        End Try
+    End Sub
+
     ''' <summary>Solicitudes > Aprobar [F7] on a saved request: confirmed, the comment typed in its own dialog approves it
     ''' with that comment.</summary>
     <Fact>
