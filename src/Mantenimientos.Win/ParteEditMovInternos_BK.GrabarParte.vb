@@ -27,11 +27,11 @@ Partial Public Class ParteEditMovInternos_BK
                                     CantidadDUM = (row("cantidad") Mod rowP("factor_alm_multiplica_por"))
                                 End If
                             Next
-                            ' Single-line If: the price is 0 when the cost is 0 or the whole store
-                            ' units are 1 or fewer. Otherwise cost ÷ whole units. Example: cost
-                            ' 120, quantity 36, factor 12 gives 3 units and a price of 40.
-                            ' Quantity 12 gives 1 unit and a price of 0.
-                            If row("costo_movimiento") = 0 Then row("precio_unitario") = 0 Else If Fix(UnidadMedidaAlmacen) > 1 Then row("precio_unitario") = row("costo_movimiento") / Fix(UnidadMedidaAlmacen) Else row("precio_unitario") = 0
+                            ' Single-line If: the price is 0 when the cost is 0 or there is no whole
+                            ' store unit. Otherwise cost ÷ whole units. Example: cost 120, quantity
+                            ' 36, factor 12 gives 3 units and a price of 40. Quantity 12 gives 1 unit
+                            ' and a price of 120.
+                            If row("costo_movimiento") = 0 Then row("precio_unitario") = 0 Else If Fix(UnidadMedidaAlmacen) >= 1 Then row("precio_unitario") = row("costo_movimiento") / Fix(UnidadMedidaAlmacen) Else row("precio_unitario") = 0
                         End If
                     End If
                 Else

@@ -273,6 +273,26 @@ Public Class PantallasComprasInventarioTests
         End Try
     End Sub
 
+    ''' <summary>The Mov. Internos edit form ParteEditMovInternos_BK under Talratro (credential 111), which prices a line by its whole store units:
+    ''' 12 units of unit 05 (12 to a store unit) costing 120.00 are priced 120.00 (one whole unit was priced 0).</summary>
+    <Fact>
+    Public Sub MovInternosBKPreciaUnaUnidadDeAlmacenEntera()
+        Dim credencial = General.CredencialSistema
+        General.CredencialSistema = General.eCredencial.Talratro
+        Try
+            Using pantalla As New ParteEditMovInternos_BK With {.IdRegistro = 0, .Codigo_Documento = "008", .idalmacen = 1, .origenForm = 1}
+                pantalla.Show()
+                Dim tabla = CType(Ctl(pantalla, "GridControl1").DataSource, DataTable), r = tabla.NewRow()
+                r("codigo_producto") = "1000100001" : r("codigo_unimed") = "05" : r("cantidad") = 12D : r("costo_movimiento") = 120D
+                tabla.Rows.Add(r)
+                pantalla.Actualizar("1000100001")
+                Assert.Equal(120D, CDec(r("precio_unitario")))
+            End Using
+        Finally
+            General.CredencialSistema = credencial
+        End Try
+    End Sub
+
     ''' <summary>Solicitudes > Aprobar [F7] on a saved request: confirmed, the comment typed in its own dialog approves it
     ''' with that comment.</summary>
     <Fact>
