@@ -126,6 +126,11 @@ Public Class LiquidiacionConsignaciones
             Dim det As New Kardex_BE.DetalleBE
             Dim col_det As New List(Of Kardex_BE.DetalleBE)
             Dim almacen As Integer = 0
+            ' Every checked row needs a non-zero Por Devolver before any warehouse is saved.
+            For Each rv As DataRow In TBDet.Select("ok='" & True & "' and por_devolver=0")
+                AlertControl1.Show(Me, "Denegado", "Debe ingresar la cantidad Por Devolver para el código " & rv("codigo_producto"), "", My.Resources.problema)
+                Exit Sub
+            Next
             For Each row1 As DataRow In TBDet.Select("ok='" & True & "'", "idalmacen")
                 For Each row As DataRow In TBDet.Select("ok='" & True & "' and idalmacen=" & row1("idalmacen"))
                     ' The outer rows come sorted by warehouse, so almacen holds the last warehouse

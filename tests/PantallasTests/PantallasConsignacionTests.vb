@@ -243,8 +243,9 @@ Public Class PantallasConsignacionTests
         End Try
     End Sub
 
-    ''' <summary>Liquidación de Consignaciones (25): consignments out of warehouses 1, 2 and 1 again, all ticked with 1 Por Devolver: Genera Devolución
-    ''' makes one return for each warehouse, 2 into warehouse 1 and 1 into 2 (warehouse 1's was made twice).</summary>
+    ''' <summary>Liquidación de Consignaciones (25): consignments out of warehouses 1, 2 and 1 again, all ticked, Genera Devolución refused while
+    ''' warehouse 2's line has no Por Devolver and then with 1 on each, makes one return for each warehouse, 2 into warehouse 1 and 1 into 2
+    ''' (warehouse 1's was made twice).</summary>
     <Fact>
     Public Sub Devolucion_de_consignaciones_de_dos_almacenes_hace_una_por_almacen()
         Dim ids = {ConsignacionDeTresCajas(), Consignacion("6000100001", 3, 15, 0, 38.14D, 6.86D, Nothing, almacen:=2), ConsignacionDeTresCajas()}
@@ -258,8 +259,12 @@ Public Class PantallasConsignacionTests
                 For Each k In ids
                     Enfocar(vista, k)
                     MarcarEnfocada(liquidacion)
-                    vista.SetFocusedRowCellValue("por_devolver", 1D)
+                    If k <> ids(1) Then vista.SetFocusedRowCellValue("por_devolver", 1D)
                 Next
+                ' Refused for warehouse 2's line, ticked with no Por Devolver: nothing is saved (warehouse 1's was, and saved again below).
+                Confirmando(Sub() Ctl(liquidacion, "btnDevolucion").PerformClick())
+                Enfocar(vista, ids(1))
+                vista.SetFocusedRowCellValue("por_devolver", 1D)
                 Confirmando(Sub() Ctl(liquidacion, "btnDevolucion").PerformClick())
                 Terminado(Ctl(liquidacion, "BackgroundWorker1"))
             End Using
