@@ -133,10 +133,10 @@ Public Class Man_Interfaces
     Try
       Dim _MensajeConfirmacion As New Mensaje_Confirmacion
       _MensajeConfirmacion.Titulo = "Pregunta"
-      _MensajeConfirmacion.Mensaje = "¿Esta seguro de eliminar la Maquina seleccionada?"
+      _MensajeConfirmacion.Mensaje = "¿Esta seguro de eliminar la Interface seleccionada?"
       _MensajeConfirmacion.ShowDialog()
       If _MensajeConfirmacion.Respuesta Then
-        If BusinessLogic.ConsumoMaquinaria_BL.anulado(gvInterfaces.GetFocusedRowCellValue("idmaquinaria"), gvInterfaces.GetFocusedRowCellValue("idauditoria")) Then
+        If BL.anulado(gvInterfaces.GetFocusedRowCellValue("idinterfaces")) Then
           Actualizar()
         End If
       End If

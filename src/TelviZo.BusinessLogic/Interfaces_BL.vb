@@ -29,6 +29,11 @@ Public Class Interfaces_BL
         Return Datos.Ejecutar("UPDATE interfaces SET interfaces = @Interfaces, abreviado = @Abreviado WHERE idinterfaces = @IdInterfaces", Datos.DeBE(BE)) > 0
     End Function
 
+    ''' <summary>Annuls the interface (state 05), which the lists for requirements and orders leave out.</summary>
+    Public Function anulado(ByVal IdInterfaces As Object) As Boolean
+        Return Datos.Ejecutar("UPDATE interfaces SET codigo_estado = '05' WHERE idinterfaces = @id", "@id", CInt(Val(If(IdInterfaces, 0)))) > 0
+    End Function
+
     ''' <summary>Transfer lines with their interface; Condicion is given SQL over A (the transfer) and F (its store).</summary>
     Public Function traerInterfacesDetallado(ByVal Condicion As String) As DataTable
         Return Datos.Tabla("SELECT A.idreposicion, i.interfaces AS interface, t.tipo, A.fecha_emision, A.fecha_vence, ao.almacen AS almacen_origen, ad.almacen AS almacen_destino, " &

@@ -433,6 +433,23 @@ Public Class ComercialTests
         End Using
     End Sub
 
+    ''' <summary>Interfaces > Anular, confirmed, annuls the interface focused (05): it annulled a machine by a column the list lacks.</summary>
+    <Fact>
+    Public Sub InterfacesAnulaLaInterfaceSeleccionada()
+        Dim id = CInt(Ejecutar("INSERT INTO interfaces (interfaces, abreviado) VALUES ('T ANULAR', 'TA') RETURNING idinterfaces"))
+        Try
+            Using pantalla As New Man_Interfaces
+                pantalla.Show()
+                Dim vista = Ctl(pantalla, "gvInterfaces")
+                vista.FocusedRowHandle = Enumerable.Range(0, vista.RowCount).First(Function(i) CInt(vista.GetRowCellValue(i, "idinterfaces")) = id)
+                Confirmando(AddressOf pantalla.anular)
+            End Using
+            Assert.Equal("05", Ejecutar("SELECT codigo_estado FROM interfaces WHERE idinterfaces = @i", "@i", id))
+        Finally
+            Ejecutar("DELETE FROM interfaces WHERE idinterfaces = @i", "@i", id)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub UsuariosListaLosUsuarios()
         General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
