@@ -111,7 +111,7 @@ Public Class TransferenciasConsignacionComercial
             mensaje.ShowDialog()
 
             If mensaje.Respuesta Then
-                If BL.Anula(gvPrincipal.GetFocusedRowCellValue("idpartida"), gvPrincipal.GetFocusedRowCellValue("idauditoria")) Then
+                If BL.Anula(gvPrincipal.GetFocusedRowCellValue("idpedido"), gvPrincipal.GetFocusedRowCellValue("idauditoria")) Then
                     AlertControl1.Show(Me, "Éxito", "Se anulo el registro.", "", My.Resources.accept)
                     actualizar()
                 Else

@@ -109,6 +109,29 @@ Public Class PantallasCTests
         End Try
     End Sub
 
+    ''' <summary>Pedidos en Consignación (both lists) > Anular, confirmed, annuls the order focused (05): they gave the business layer a column the
+    ''' list lacks.</summary>
+    <Fact>
+    Public Sub AnularUnPedidoDeLaListaLoAnula()
+        Dim pedido = CInt(Ejecutar("INSERT INTO pedido (fecha, idalmacen, idtipo_transferencia) VALUES (@f, 1, 1) RETURNING idpedido", "@f", Now))
+        Try
+            For Each pantalla As Form In New Form() {New TransferenciasConsignacion, New TransferenciasConsignacionComercial}
+                Ejecutar("UPDATE pedido SET codigo_estado = '01' WHERE idpedido = @p", "@p", pedido)
+                Using pantalla
+                    pantalla.Show()
+                    Terminado(Ctl(pantalla, "hiloDatos"))
+                    Ctl(pantalla, "gcPrincipal").DataSource = New Pedidos_BL().tranferenciaPedidos(Today, Today, "a.idpedido = " & pedido)
+                    Ctl(pantalla, "gvPrincipal").FocusedRowHandle = 0
+                    Confirmando(Sub() CObj(pantalla).anular())
+                    Terminado(Ctl(pantalla, "hiloDatos"))
+                End Using
+                Assert.Equal("05", Ejecutar("SELECT codigo_estado FROM pedido WHERE idpedido = @p", "@p", pedido))
+            Next
+        Finally
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", pedido)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub RecepcionPorPickingPideElPrivilegioEIngresaSoloLoContado()
         Dim transito = Almacen("HC TRANSITO"), destino = Almacen("HC DESTINO")
