@@ -67,6 +67,15 @@ Module Pantalla
         Loop
     End Sub
 
+    ''' <summary>The user's rights (General.TB_Acceso, which UsuarioBL.EsAccesible reads) as one right on one program; the test sets
+    ''' TB_Acceso back to Nothing when it ends.</summary>
+    Sub ConAcceso(programa As Integer, tipo As Integer)
+        General.TB_Acceso = New DataTable
+        General.TB_Acceso.Columns.Add("codigo", GetType(Integer))
+        General.TB_Acceso.Columns.Add("tipo_acceso", GetType(Integer))
+        General.TB_Acceso.Rows.Add(programa, tipo)
+    End Sub
+
     ''' <summary>The user clicks the check of the cell: Mono toggles it in edit mode, and the click on its content posts the tick.</summary>
     Sub Marcar(celda As DataGridViewCell)
         Dim tabla = celda.DataGridView

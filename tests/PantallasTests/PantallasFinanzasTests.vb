@@ -45,10 +45,7 @@ Public Class PantallasFinanzasTests
     ''' checks) gets Nuevo, and no Exportar without that right (the list followed the rights of the operation types).</summary>
     <Fact>
     Public Sub DetraccionesSigueLosPermisosDeSusTiposDeBienOServicio()
-        General.TB_Acceso = New DataTable
-        General.TB_Acceso.Columns.Add("codigo", GetType(Integer))
-        General.TB_Acceso.Columns.Add("tipo_acceso", GetType(Integer))
-        General.TB_Acceso.Rows.Add(General.ePrograma.Man_Tipo_Bien_Servicio_Tesoreria, eTipoAcceso.Agregar)
+        ConAcceso(General.ePrograma.Man_Tipo_Bien_Servicio_Tesoreria, eTipoAcceso.Agregar)
         Try
             Using lista As New Man_Detraccion_Tipo_Bien_Servicio
                 lista.Show()

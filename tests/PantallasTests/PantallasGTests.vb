@@ -182,10 +182,7 @@ Public Class PantallasGTests
     ''' without that right (the list followed the rights of Man TC).</summary>
     <Fact>
     Public Sub FeriadosSigueLosPermisosDeFeriados()
-        General.TB_Acceso = New DataTable
-        General.TB_Acceso.Columns.Add("codigo", GetType(Integer))
-        General.TB_Acceso.Columns.Add("tipo_acceso", GetType(Integer))
-        General.TB_Acceso.Rows.Add(General.ePrograma.MantFeriados, eTipoAcceso.Nuevo)
+        ConAcceso(General.ePrograma.MantFeriados, eTipoAcceso.Nuevo)
         Try
             Using lista As New Man_Feriado
                 lista.Show()

@@ -264,10 +264,7 @@ Public Class PantallasProductoTests
     ''' <summary>Máximo y Mínimos (251): a user who may export products but not delete them gets no Eliminar (it followed the export right).</summary>
     <Fact>
     Public Sub TopesSinPermisoDeEliminarNoMuestranEliminar()
-        General.TB_Acceso = New DataTable
-        General.TB_Acceso.Columns.Add("codigo", GetType(Integer))
-        General.TB_Acceso.Columns.Add("tipo_acceso", GetType(Integer))
-        General.TB_Acceso.Rows.Add(General.ePrograma.MantenimientoProducto, eTipoAcceso.Exportacion)
+        ConAcceso(General.ePrograma.MantenimientoProducto, eTipoAcceso.Exportacion)
         Try
             Using pantalla As New Topes
                 pantalla.Show()
