@@ -575,7 +575,9 @@ Public Class TransformacionesEdit
             menscon.Mensaje = "¿Esta seguro de Aprobar la transformación Nro " & Idtransformacion & "?"
             menscon.ShowDialog()
             If menscon.Respuesta = True Then
-                generaParte("E", "007")
+                If generaParte("E", "007") = False Then
+                    Exit Sub
+                End If
                 Dim iddocumento As Integer = Kardex_BL.Nuevo(BEKardex, Nothing, Nothing, Nothing, Nothing)
                 If BLTransformacion.confirmaMovimiento(Idtransformacion, iddocumento, "E") = True Then
                     If BLTransformacion.aprobar(Idtransformacion, BE.Idauditoria) = True Then

@@ -238,6 +238,25 @@ Public Class PantallasInventarioReposicionTests
             "JOIN transformacion t ON t.idkardex_entrada = d.idkardex WHERE t.idtransformacion = @t", "@t", id))))
     End Sub
 
+    ''' <summary>Aprobar answered Sí whose entry document header is closed with Salir posts no entry and leaves the transformation unapproved.</summary>
+    <Fact>
+    Public Sub TransformacionSinCabeceraDeIngresoNoSeAprueba()
+        Dim id = New Transformaciones_BL().nuevo(New TransformacionesBE With {.Idalmacen = 1, .Fecha_emision = Now, .Tipo_cambio = 3.75D, .Detalles = {
+            New TransformacionesBE.DetalleBE With {.Secuencia = 1, .Codigo_producto = Producto(), .Entrada_salida = "E", .Cantidad = 5},
+            New TransformacionesBE.DetalleBE With {.Secuencia = 2, .Codigo_producto = Producto(), .Entrada_salida = "S", .Cantidad = 5, .Costo_unitario = 10}}.ToList()})
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub() Application.OpenForms.OfType(Of CabeceraGuias).ToList().ForEach(Sub(f) f.Close())
+            Confirmando(Sub()
+                            t.Start()
+                            Using pantalla As New TransformacionesEdit With {.Idtransformacion = id, .Padre = New Transformaciones}
+                                pantalla.Show()
+                                pantalla.aprobar()
+                            End Using
+                        End Sub)
+        End Using
+        Assert.Equal("N|0", CStr(Ejecutar("SELECT flag_aprobacion || '|' || COALESCE(idkardex_entrada, 0) FROM transformacion WHERE idtransformacion = @t", "@t", id)))
+    End Sub
+
     ''' <summary>The list shows a saved transformation not yet approved (state 06) in process, as its edit screen reads it, not as the shared
     ''' state 06's PAGADO.</summary>
     <Fact>
