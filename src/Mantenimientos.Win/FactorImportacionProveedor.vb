@@ -200,9 +200,9 @@ Public Class FactorImportacionProveedor
                 fac.factorChico = fila.Item("factor")
                 ' Imported factors are always stored as active.
                 fac.codigo_estado = "01"
-                ' The match is by supplier name only, with quotes doubled for the SQL literal
-                ' (O'Brien becomes O''Brien). Shipment type and port do not take part.
-                Dim cod As DataTable = BL.traerTodos(" and p.persona ='" & fila.Item("proveedor").ToString().Replace("'", "''") & "'")
+                ' The match is by supplier name, with quotes doubled for the SQL literal (O'Brien
+                ' becomes O''Brien), and by shipment type and port, as a factor is kept for each.
+                Dim cod As DataTable = BL.traerTodos(" and p.persona ='" & fila.Item("proveedor").ToString().Replace("'", "''") & "' and a.idtipo_embarque = " & fac.idTipo_Embarque & " and a.idpuerto = " & fac.idpuerto)
                 If cod.Rows.Count = 0 Then
                     BL.nuevo(fac)
                 Else

@@ -84,6 +84,35 @@ Public Class PantallasImportacionesTests
         End Try
     End Sub
 
+    ''' <summary>Importar of two rows of the demo supplier, by air and by sea to CALLAO, keeps a factor for each shipment type.</summary>
+    <Fact>
+    Public Sub Factores_importados_de_un_proveedor_quedan_uno_por_embarque()
+        Dim filas As New DataTable
+        filas.Columns.Add("idproveedor", GetType(Integer)) : filas.Columns.Add("proveedor") : filas.Columns.Add("idEmbarque", GetType(Integer))
+        filas.Columns.Add("idpuerto", GetType(Integer)) : filas.Columns.Add("factor", GetType(Decimal))
+        filas.Rows.Add(2, "PROVEEDOR DEMO S.A.C.", 1, 1, 7.4311D) : filas.Rows.Add(2, "PROVEEDOR DEMO S.A.C.", 2, 1, 7.4322D)
+        Try
+            Using pantalla As New FactorImportacionProveedor, t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of importarFactorImportacionProveedor).ToList()
+                                           f.Tabla = filas
+                                           Ctl(f, "btnAceptar").Enabled = True
+                                           f.Aceptar()
+                                       Next
+                                   End Sub
+                pantalla.Show()
+                Terminado(Ctl(pantalla, "hiloDatos"))
+                t.Start()
+                Ctl(pantalla, "btnImportar").PerformClick()
+                Terminado(Ctl(pantalla, "hiloDatos"))
+            End Using
+            Assert.Equal("1:7.4311 2:7.4322", CStr(Ejecutar("SELECT string_agg(idtipo_embarque || ':' || factorchico, ' ' ORDER BY idtipo_embarque) FROM factor_importacion_proveedor " &
+                                                            "WHERE idpersona = 2 AND factorchico IN (7.4311, 7.4322)")))
+        Finally
+            Ejecutar("DELETE FROM factor_importacion_proveedor WHERE idpersona = 2 AND factorchico IN (7.4311, 7.4322)")
+        End Try
+    End Sub
+
     ''' <summary>Compras > Packing List: Activar on a packing list in status 02 moves that packing list to status 01.</summary>
     <Fact>
     Public Sub Packing_list_inactivo_se_activa()
