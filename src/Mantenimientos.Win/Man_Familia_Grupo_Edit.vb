@@ -161,7 +161,11 @@ Public Class Man_Familia_Grupo_Edit
                     ' id 12 give "D:\img\12.JPG".
                     If My.Computer.FileSystem.FileExists(System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") & _Id_Registro & ".JPG") Then
                         Dim s As New System.IO.FileStream(System.Configuration.ConfigurationManager.AppSettings("ruta_sublineas_pos") & _Id_Registro & ".JPG", System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                        peFoto.Image = System.Drawing.Image.FromStream(s, True, True)
+                        ' A copy, so the picture outlives the stream closed below and GrabarImagen can
+                        ' save it after the file is removed.
+                        Using img As System.Drawing.Image = System.Drawing.Image.FromStream(s, True, True)
+                            peFoto.Image = New System.Drawing.Bitmap(img)
+                        End Using
                         If Not IsDBNull(s) Then s.Close()
                     End If
                 End If
