@@ -102,7 +102,7 @@ Partial Public Class Man_Plantilla_Edit
                     Rpt = New SPM.Reporte.RptFactura()
 
                 Case ePlantilla.boleta_electronica_peru
-
+                    Rpt = New SPM.Reporte.RptFactura()
                 Case ePlantilla.Consumo
                     Rpt = New Reportes.Win.RPTVentaMayorista()
                 Case ePlantilla.Anterior_x_Cobrar

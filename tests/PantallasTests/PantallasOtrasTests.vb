@@ -469,4 +469,19 @@ Public Class PantallasOtrasTests
         End Try
     End Sub
 
+    ''' <summary>Plantillas: a new template of the electronic receipt kind opens on the electronic document's report and Grabar stores its layout.</summary>
+    <Fact>
+    Public Sub PlantillaDeBoletaElectronicaSeGrabaConSuDiseno()
+        Try
+            Using lista As New Man_Plantilla, pantalla As New Man_Plantilla_Edit With {.Id_Registro = 0, .Padre = lista, .Plantilla = General.ePlantilla.boleta_electronica_peru}
+                pantalla.Show()
+                Ctl(pantalla, "txtPlantilla").EditValue = "PLANTILLA BOLETA T"
+                pantalla.Grabar()
+            End Using
+            Assert.Contains("DisplayName=""Comprobante electrónico""", CStr(Ejecutar("SELECT archivo FROM plantilla WHERE plantilla = 'PLANTILLA BOLETA T'")))
+        Finally
+            Ejecutar("DELETE FROM plantilla WHERE plantilla = 'PLANTILLA BOLETA T'")
+        End Try
+    End Sub
+
 End Class
