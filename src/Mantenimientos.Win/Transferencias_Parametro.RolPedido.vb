@@ -63,13 +63,10 @@ Partial Public Class Transferencias_Parametro
             If rowbusqueda Is Nothing Then
 
                 Dim cantidadSemana As Int32
-                ' The week count follows the spinner's year, not the periodo argument: a leap year
-                ' such as 2024 gives 53 weeks, any other year gives 52.
-                If DateTime.IsLeapYear(Convert.ToInt32(sePeriodoRol.Value)) Then
-                    cantidadSemana = 53
-                Else
-                    cantidadSemana = 52
-                End If
+                ' The week count follows the spinner's year, not the periodo argument: it is the week
+                ' of December 31 as the white list numbers weeks (Sunday first, week 1 holds January
+                ' 1), so 2025 gives 53 weeks and 2028 gives 54.
+                cantidadSemana = DatePart(DateInterval.WeekOfYear, New Date(Convert.ToInt32(sePeriodoRol.Value), 12, 31), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
 
 
                 For i As Integer = 1 To cantidadSemana

@@ -54,7 +54,7 @@ Public Class ReposicionesParametros_BL
     End Function
 
     ''' <summary>Saves the screen's tables: category and line shares, brands, white list and the order cycle of the periods shown
-    ''' (semana "S1".."S53" in TBRolPedido is stored as its number).</summary>
+    ''' (semana "S1".."S54" in TBRolPedido is stored as its number).</summary>
     Public Shared Function Grabar_Parametros(ByVal TBCategorias As DataTable, ByVal TBLineas As DataTable, ByVal TBMarcas As DataTable,
                                              ByVal TBListaBlanca As DataTable, ByVal TBRolPedido As DataTable) As Boolean
         Using l As New Datos.Lote

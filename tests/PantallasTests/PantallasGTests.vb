@@ -278,6 +278,18 @@ Public Class PantallasGTests
         End Try
     End Sub
 
+    ''' <summary>Rol de Pedido: a period with no saved weeks gets a row for each week up to December 31's, as the white list numbers them
+    ''' (2093, a common year, ends in week 53).</summary>
+    <Fact>
+    Public Sub Transferencias_ParametroRolNuevoLlegaALaSemanaDel31DeDiciembre()
+        Using pantalla As New Transferencias_Parametro
+            pantalla.Show()
+            Ctl(pantalla, "sePeriodoRol").EditValue = 2093D
+            Dim semanas = DirectCast(Ctl(pantalla, "gcRolPedido").DataSource, DataTable).Select("periodo = 2093")
+            Assert.Equal({"53", "S53"}, {CStr(semanas.Length), CStr(semanas.Last()("semana"))})
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ReposicionesLocalEditUnCornerVaConPersonaYNoConSucursal()
         Using pantalla As New ReposicionesLocalEdit With {.idlocal = 2}
