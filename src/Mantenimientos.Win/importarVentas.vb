@@ -272,7 +272,8 @@ Public Class importarVentas
 
     End Sub
     ''' <summary>
-    ''' Records one sale per row, skipping rows with no net amount.
+    ''' Records each sale once, at the first row of its series and number (llenaDocumento takes all its rows),
+    ''' skipping rows with no net amount.
     ''' </summary>
     Private Sub BarLargeButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarLargeButtonItem2.ItemClick
         Try
@@ -284,6 +285,7 @@ Public Class importarVentas
 
                 '************Validaciones de datos ***********
                 If IsDBNull(fila("monto_neto")) Then Continue For
+                If TBTemp.Select("nro_serie='" & fila("nro_serie") & "' and numerodoc='" & fila("numerodoc") & "'")(0) IsNot fila Then Continue For
 
                 '***************************
                 DocumentoVentaBE = llenaDocumento(fila, fila("idpersona"))

@@ -651,7 +651,8 @@ Public Class PantallasPuntoVentaTests
 
     ''' <summary>Importar Ventas (96): a sheet's manual boleta (BMANUAL) of series 004, brought in by Importar (its dialog hands back the row as
     ''' Abrir reads it), related and saved by Procesar, keeps the series and number of its row (the register's next boleta number took their place),
-    ''' and goes to the customer of its RUC (CLIENTE DEMO, 15; it was looked up as a DNI and made again), with its igv as the header's tax (it was 0).</summary>
+    ''' and goes to the customer of its RUC (CLIENTE DEMO, 15; it was looked up as a DNI and made again), with its igv as the header's tax (it was 0);
+    ''' its second row (a second line) is one of its lines, not a second sale.</summary>
     <Fact>
     Public Sub Venta_importada_guarda_la_serie_y_el_numero_de_su_hoja()
         Dim numero = CInt(Now.Ticks Mod 900000) + 100000, nombre = "IMPORTADA " & Now.Ticks
@@ -659,6 +660,8 @@ Public Class PantallasPuntoVentaTests
                                        For Each f In Application.OpenForms.OfType(Of ImportarVentasXLS).Where(Function(x) x.Visible AndAlso x.Tabla.Rows.Count = 0).ToList()
                                            f.Tabla.Rows.Add("BMANUAL", "004", CStr(numero), Today, "20601234565", nombre, Nothing, "S SOLES", 1D, 100D, 18D,
                                                             118D, Nothing, Nothing, "1000100001", 1D, 118D, 0D, 118D, "EF EFECTIVO", 118D, Nothing)
+                                           f.Tabla.Rows.Add("BMANUAL", "004", CStr(numero), Today, "20601234565", nombre, Nothing, "S SOLES", 1D, 100D, 18D,
+                                                            118D, Nothing, Nothing, "3000100001", 1D, 2.5D, 0D, 2.5D, Nothing, Nothing, Nothing)
                                            f.Close()
                                        Next
                                    End Sub
@@ -672,6 +675,7 @@ Public Class PantallasPuntoVentaTests
                 Ctl(pantalla, "BarLargeButtonItem2").PerformClick()
             End Using
             Assert.Equal("4-" & numero & " 15 18.00", CStr(Ejecutar("SELECT numero_serie || '-' || numero_documento || ' ' || idpersona || ' ' || importe_impuesto FROM cabecera_documento WHERE nombre = @n", "@n", nombre)))
+            Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM detalle_documento d JOIN cabecera_documento c ON c.idtransaccion = d.idtransaccion WHERE c.nombre = @n", "@n", nombre)))
         Finally
             Ejecutar("DELETE FROM movimiento_caja_venta WHERE idtransaccion IN (SELECT idtransaccion FROM cabecera_documento WHERE nombre = @n)", "@n", nombre)
             Ejecutar("DELETE FROM detalle_documento WHERE idtransaccion IN (SELECT idtransaccion FROM cabecera_documento WHERE nombre = @n)", "@n", nombre)
