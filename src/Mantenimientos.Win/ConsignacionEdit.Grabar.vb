@@ -103,9 +103,9 @@ Partial Public Class ConsignacionEdit
 
         Next
 
-        ' The tax shown is recomputed here from SubTotal less the global discount, replacing the
-        ' per-row sum built in the loop. Example: 1000 less 100 at 18% gives 162.
-        Impuesto = (SubTotal - txtDescuentoGlobal.EditValue) * (cbIGV.EditValue / 100)
+        ' The tax shown is recomputed here from the taxed SubTotal (less the exempt rows) less the global
+        ' discount, replacing the per-row sum built in the loop. Example: 1000 less 100 at 18% gives 162.
+        Impuesto = (SubTotal - Inafecto - txtDescuentoGlobal.EditValue) * (cbIGV.EditValue / 100)
 
         If chIncluyeIGV.Checked Then
             txtSubTotal.EditValue = SubTotal - txtDescuentoGlobal.EditValue - Inafecto

@@ -53,6 +53,23 @@ Public Class PantallasConsignacionTests
         End Try
     End Sub
 
+    ''' <summary>A consignment's tax is on its taxed lines only: 100 taxed and 50 exempt (flag_inafecto S) at 18 % show 18 of tax (the exempt 50 was taxed too).</summary>
+    <Fact>
+    Public Sub Consignacion_no_cobra_impuesto_a_la_linea_inafecta()
+        Using pantalla As New ConsignacionEdit With {.Codigo_documento = "008", .Flag_consignacion = "S"}
+            pantalla.Show()
+            Ctl(pantalla, "cbIGV").EditValue = 18D
+            Dim tb As DataTable = Ctl(pantalla, "gcPrincipal").DataSource
+            For Each linea In {(100D, "N"), (50D, "S")}
+                Dim fila = tb.NewRow()
+                fila("cantidad") = 1D : fila("precio_unitario") = linea.Item1 : fila("porc_descuento") = 0D : fila("flag_inafecto") = linea.Item2
+                tb.Rows.Add(fila)
+            Next
+            pantalla.Actualizar_Labels()
+            Assert.Equal(18D, CDec(Ctl(pantalla, "txtImpuesto").EditValue))
+        End Using
+    End Sub
+
     ''' <summary>A new consignment whose lines Importar brings from a sheet of codigo_producto, cantidad and precio_unitario (two rows): Aceptar
     ''' adds both, priced by the customer's list, and Grabar saves them.</summary>
     <Fact>
