@@ -286,8 +286,8 @@ Public Class PercepcionesEdit
         Parameters.Add("nombre_rs", busCliente.Descripcion)
         Parameters.Add("numero_documento", txtNumero.EditValue)
         Parameters.Add("numero_serie", cbSerie.EditValue)
-        ' Needs the customer's lookup table to have a row, that is, a customer selected.
-        Parameters.Add("direccion", busCliente.Tabla.Rows(0).Item("direccion"))
+        ' The customer's address; blank while no customer is selected (its lookup table has no row).
+        Parameters.Add("direccion", If(busCliente.Tabla Is Nothing OrElse busCliente.Tabla.Rows.Count = 0, "", busCliente.Tabla.Rows(0).Item("direccion")))
         ' Report file comes from the selected series; DBNull becomes an empty string.
         Dim Archivo As String = IIf(IsDBNull(cbSerie.GetColumnValue("archivo")), "", cbSerie.GetColumnValue("archivo"))
         Dim Resultado As String = Util.launchReport(Parameters, tbDetalle, 5025, "PERCEPCION", Report, Archivo)

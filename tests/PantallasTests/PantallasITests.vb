@@ -65,6 +65,15 @@ Public Class PantallasITests
         End Try
     End Sub
 
+    ''' <summary>Vista Previa of a new perception before a customer is chosen goes on to the print (its address blank) instead of failing on the customer's row.</summary>
+    <Fact>
+    Public Sub PercepcionesEditVistaPreviaSinClienteNoFalla()
+        Using pantalla As New PercepcionesEdit
+            pantalla.Show()
+            Assert.Null(Record.Exception(Sub() pantalla.imprimir()))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PercepcionesEliminaElDocumentoElegido()
         ' A perception document (PER, 040) of today: the list shows it and Eliminar, answered Si, deletes it.
