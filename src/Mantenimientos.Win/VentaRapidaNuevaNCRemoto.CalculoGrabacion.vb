@@ -280,7 +280,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
         Me.GrabarKardex()
 
         Dim Codigo As Integer
-        If Codigo = "" Then
+        If Codigo = 0 Then
             Me.AlertControl1.Show(Me, "Error", "No se grabo el registro", "error", My.Resources.problema)
             Me.Tag = "0"
             Me.Close()
@@ -341,7 +341,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
         Me.GrabarKardex()
 
         Dim Codigo As Integer
-        If Codigo = "" Then
+        If Codigo = 0 Then
             Me.AlertControl1.Show(Me, "Error", "No se grabo el registro", "error", My.Resources.problema)
             Me.Tag = "0"
             Me.Close()
