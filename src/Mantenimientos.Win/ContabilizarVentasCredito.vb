@@ -243,6 +243,7 @@ Public Class ContabilizarVentasCredito
                 End Try
             Next
         Catch ex As Exception
+            msg_error_contabilizar = msg_error_contabilizar & " " & ex.Message
         End Try
     End Sub
 
@@ -728,6 +729,7 @@ Public Class ContabilizarVentasCredito
     End Sub
 
     Private Sub hiloContabilizar_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles hiloContabilizar.RunWorkerCompleted
+        If e.Error IsNot Nothing Then msg_error_contabilizar = e.Error.Message
         voucherFin()
     End Sub
     Public Sub voucherFin()

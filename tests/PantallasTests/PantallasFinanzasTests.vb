@@ -309,6 +309,20 @@ Public Class PantallasFinanzasTests
                                                              "FROM voucher_detalle WHERE idvoucher = @v", "@v", id))
     End Sub
 
+    ''' <summary>Contabilizar Ventas Crédito (319): Contabilizar before any search posts nothing and says so with an Error alert, as Contabilizar Ventas
+    ''' does, not with Éxito.</summary>
+    <Fact>
+    Public Sub ContabilizarSinListaNoAvisaExito()
+        Using F As New ContabilizarVentasCredito
+            F.Show()
+            Dim antes = Errores()
+            Confirmando(Sub() DirectCast(Ctl(F, "btnContabilizar"), DevExpress.XtraBars.BarItem).PerformClick())
+            Terminado(Ctl(F, "hiloContabilizar"))
+            Terminado(Ctl(F, "hiloDatos"))
+            Assert.NotEmpty(Errores().Except(antes))
+        End Using
+    End Sub
+
     ''' <summary>Reg. Doc. Ventas (51): Anular of an invoice whose collection is posted (Contabilizar Ventas Crédito, 319) is refused, as before it is posted.</summary>
     <Fact>
     Public Sub AnularVentaConCobranzaContabilizadaSeNiega()
