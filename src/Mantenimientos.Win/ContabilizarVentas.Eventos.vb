@@ -137,6 +137,7 @@ Partial Public Class ContabilizarVentas
     ''' Raised on the UI thread, so voucherFin can update controls safely.
     ''' </summary>
     Private Sub hiloContabilizar_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles hiloContabilizar.RunWorkerCompleted
+        If e.Error IsNot Nothing Then msg_error_contabilizar = e.Error.Message
         voucherFin()
     End Sub
 

@@ -11,8 +11,8 @@ Partial Public Class ContabilizarVentas
 
     Public Sub voucherInicio()
         Dim strDoc As String = ""
-        ' These lookups run before the Try, so a failure here reaches the caller instead of
-        ' msg_error_contabilizar.
+        ' These lookups run before the Try, so a failure here ends the worker and reaches
+        ' msg_error_contabilizar through hiloContabilizar_RunWorkerCompleted.
         libro_cobranza = Libro_Contable_BL.Obtener_Detalles("COBRANZA EN TIENDAS").Codigo_Libro
         libro_ventas = Libro_Contable_BL.Obtener_Detalles("REGISTRO DE VENTAS").Codigo_Libro
 
