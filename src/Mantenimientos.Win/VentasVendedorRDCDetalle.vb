@@ -63,28 +63,24 @@ Public Class VentasVendedorRDCDetalle
     Sub Buscar_Inicio()
         Try
 
-            ' The four tables are only reloaded when idmodulo is 30. For any other module they
-            ' keep their previous contents.
-            If (idmodulo = 30) Then
-                TBDetalle = ConsultasVentasCaja_BL.VentasVendedorDetalle(fechaIni, fechaFin, tiendaSel)
-                TBSucursal = ConsultasVentasCaja_BL.VentasVendedorSucursal(fechaIni, fechaFin, tiendaSel)
-                TBAcumulado = ConsultasVentasCaja_BL.VentasVendedorDetalleAcumulado(fechaIni, fechaFin, tiendaSel)
-                Dim strHoraFin As String
-                Dim strHoraIni As String
-                ' The hour editors are visible only while the "H" tab is selected (see
-                ' tabConsulta_Click). Otherwise empty strings are passed, so the hour query gets
-                ' no range.
-                If (horaVisibleSel) Then
-                    ' Hours go as two-digit text, e.g. 9 becomes "09" and 23 stays "23".
-                    strHoraIni = String.Format("{0:00}", horaIniSel)
-                    strHoraFin = String.Format("{0:00}", horaFinSel)
-                Else
-                    strHoraIni = ""
-                    strHoraFin = ""
-                End If
-
-                TBHora = ConsultasVentasCaja_BL.VentasVendedorDetalleXhora(fechaIni, fechaFin, tiendaSel, strHoraIni, strHoraFin)
+            TBDetalle = ConsultasVentasCaja_BL.VentasVendedorDetalle(fechaIni, fechaFin, tiendaSel)
+            TBSucursal = ConsultasVentasCaja_BL.VentasVendedorSucursal(fechaIni, fechaFin, tiendaSel)
+            TBAcumulado = ConsultasVentasCaja_BL.VentasVendedorDetalleAcumulado(fechaIni, fechaFin, tiendaSel)
+            Dim strHoraFin As String
+            Dim strHoraIni As String
+            ' The hour editors are visible only while the "H" tab is selected (see
+            ' tabConsulta_Click). Otherwise empty strings are passed, so the hour query gets
+            ' no range.
+            If (horaVisibleSel) Then
+                ' Hours go as two-digit text, e.g. 9 becomes "09" and 23 stays "23".
+                strHoraIni = String.Format("{0:00}", horaIniSel)
+                strHoraFin = String.Format("{0:00}", horaFinSel)
+            Else
+                strHoraIni = ""
+                strHoraFin = ""
             End If
+
+            TBHora = ConsultasVentasCaja_BL.VentasVendedorDetalleXhora(fechaIni, fechaFin, tiendaSel, strHoraIni, strHoraFin)
             TBSucursal.AcceptChanges()
             TBDetalle.AcceptChanges()
             TBAcumulado.AcceptChanges()

@@ -1673,4 +1673,14 @@ Public Class PantallasPuntoVentaTests
         End Using
     End Sub
 
+    ''' <summary>Ventas por Vendedor opened from another module (21, Punto de Venta's) lists the sales per seller too, instead of an Error alert and empty grids.</summary>
+    <Fact>
+    Public Sub Ventas_por_vendedor_de_otro_modulo_tambien_lista()
+        Using pantalla As New VentasVendedorRDCDetalle With {.idmodulo = 21}
+            pantalla.Show()
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
+            Assert.IsType(Of DataTable)(Ctl(pantalla, "GridVentas").DataSource)
+        End Using
+    End Sub
+
 End Class
