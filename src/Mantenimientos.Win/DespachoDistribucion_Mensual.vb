@@ -13,6 +13,8 @@ Public Class DespachoDistribucion_Mensual
     Private TBMes As New DataTable
     Private TBAnio As New DataTable
     Dim MesExcel As String = ""
+    Dim mesSel, anioSel As Object
+    Dim anioTexto As String = ""
 
     ''' <summary>
     ''' Returns Nothing outside 1 to 12. Its spelling "Setiembre" differs from the combo's
@@ -168,21 +170,21 @@ Public Class DespachoDistribucion_Mensual
 
             ' An empty lookup gives null or DBNull. Stopping here leaves miDataTable untouched, so
             ' the grid rebinds to the previous results.
-            If IsDBNull(cbMes.EditValue) = True Or cbMes.EditValue = Nothing Then
-                AlertControl1.Show(Me, "Seleccionar Mes", "Debe seleccionar el mes", "ERROR", My.Resources.remove)
+            If IsDBNull(mesSel) = True Or mesSel = Nothing Then
+                Me.Invoke(New Action(Sub() AlertControl1.Show(Me, "Seleccionar Mes", "Debe seleccionar el mes", "ERROR", My.Resources.remove)))
                 Exit Sub
             End If
 
-            If IsDBNull(cbAnio.EditValue) = True Or cbAnio.EditValue = Nothing Then
-                AlertControl1.Show(Me, "Seleccionar Año", "Debe seleccionar el año", "ERROR", My.Resources.remove)
+            If IsDBNull(anioSel) = True Or anioSel = Nothing Then
+                Me.Invoke(New Action(Sub() AlertControl1.Show(Me, "Seleccionar Año", "Debe seleccionar el año", "ERROR", My.Resources.remove)))
                 Exit Sub
             End If
 
             ' The month comes from EditValue (idmes 1 to 12). The year comes from cbAnio.Text,
             ' because its EditValue is only the idanio key (1 to 11), not the year.
-            Dim id_mes As Integer = cbMes.EditValue
+            Dim id_mes As Integer = mesSel
             MesExcel = GetMes(id_mes)
-            MesExcel = MesExcel + "-" + cbAnio.Text
+            MesExcel = MesExcel + "-" + anioTexto
             Dim miColumn As DataColumn
             ' This is a new table each run, so columns from a longer previous month do not carry
             ' over.
@@ -195,16 +197,16 @@ Public Class DespachoDistribucion_Mensual
             ' per real day. For example, February of a non-leap year gives 28 columns, because day
             ' 29 stops it.
             For i = 1 To 31
-                mes_m = cbMes.EditValue
+                mes_m = mesSel
 
                 ' The string is parsed with the current culture. It is read as day-month-year only
                 ' where that culture puts the day first.
-                If Not IsDate(i & "-" & mes_m & "-" & cbAnio.Text) Then
+                If Not IsDate(i & "-" & mes_m & "-" & anioTexto) Then
                     Exit For
                 Else
                     ' fecha0 and fecha hold the same date.
-                    Dim fecha0 As DateTime = i & "-" & mes_m & "-" & cbAnio.Text
-                    Dim fecha As DateTime = i & "-" & mes_m & "-" & cbAnio.Text
+                    Dim fecha0 As DateTime = i & "-" & mes_m & "-" & anioTexto
+                    Dim fecha As DateTime = i & "-" & mes_m & "-" & anioTexto
 
                     miColumn = miDataTable.Columns.Add(i, GetType(Double))
                     miDataTable.AcceptChanges()
@@ -257,15 +259,18 @@ Public Class DespachoDistribucion_Mensual
         Catch ex As Exception
             ' Any failure ends the loop with the days filled so far. RunWorkerCompleted still
             ' binds that partial table.
-            AlertControl1.Show(Me, "Error", ex.Message, "ERROR", My.Resources.remove)
+            Me.Invoke(New Action(Sub() AlertControl1.Show(Me, "Error", ex.Message, "ERROR", My.Resources.remove)))
         End Try
     End Sub
 
     Private Sub BarLargeButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarLargeButtonItem1.ItemClick
-        ' kpi_mensual reads both combos during the run, so they stay locked until
-        ' RunWorkerCompleted enables them again.
+        ' kpi_mensual works on the values read here, on the UI thread; the combos and these
+        ' buttons stay locked until RunWorkerCompleted enables them again.
         cbMes.Enabled = False
         cbAnio.Enabled = False
+        BarLargeButtonItem1.Enabled = False
+        BarLargeButtonItem2.Enabled = False
+        mesSel = cbMes.EditValue : anioSel = cbAnio.EditValue : anioTexto = cbAnio.Text
         mpb1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
         BackgroundWorker1.RunWorkerAsync()
     End Sub
@@ -467,9 +472,6 @@ Public Class DespachoDistribucion_Mensual
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' These buttons are enabled again only in RunWorkerCompleted.
-        BarLargeButtonItem1.Enabled = False
-        BarLargeButtonItem2.Enabled = False
         Util.LiberarMemoria()
         kpi_mensual()
     End Sub

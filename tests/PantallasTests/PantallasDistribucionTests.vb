@@ -360,4 +360,19 @@ Public Class PantallasDistribucionTests
         End Try
     End Sub
 
+    ''' <summary>KPI's de Despacho y Distribución - Mensual (112): Consultar clicked twice at once runs once (the second click finds it closed)
+    ''' and lists February 2025 day by day.</summary>
+    <Fact>
+    Public Sub Kpi_mensual_consultado_dos_veces_corre_una()
+        Using pantalla As New DespachoDistribucion_Mensual
+            pantalla.Show()
+            Ctl(pantalla, "cbMes").EditValue = 2
+            Ctl(pantalla, "cbAnio").EditValue = 11
+            Ctl(pantalla, "BarLargeButtonItem1").PerformClick()
+            Ctl(pantalla, "BarLargeButtonItem1").PerformClick()
+            Terminado(Ctl(pantalla, "BackgroundWorker1"))
+            Assert.Equal(2 + 28, CType(Ctl(pantalla, "GridControl1").DataSource, DataTable).Columns.Count)
+        End Using
+    End Sub
+
 End Class
