@@ -235,14 +235,15 @@ Public Class PedidosTortevexProceso
     Sub grabar()
         Try
             Dim sucur As String = ""
+            Dim grabadas As New List(Of String)
 
             For Each filaEncontrada As DataRow In TB.Rows
-                ' A new order is saved whenever sucursal_tortevex changes from the previous row.
-                ' preparar gathers every row of that store, so each store's rows must be
-                ' contiguous.
-                If filaEncontrada("sucursal_tortevex") = sucur Then
+                ' A new order is saved at the first row of each sucursal_tortevex. preparar
+                ' gathers every row of that store, wherever they lie in the file.
+                If grabadas.Contains(filaEncontrada("sucursal_tortevex")) Then
                 Else
                     sucur = filaEncontrada("sucursal_tortevex")
+                    grabadas.Add(sucur)
                     preparar(sucur)
                     BLPedidos.nuevo(be)
                 End If

@@ -285,6 +285,37 @@ Public Class PantallasComercialPedidosTests
         End Try
     End Sub
 
+    ''' <summary>PedidosTortevexProceso: a file listing store 002, then 999, then 002 again saves one order per store, 002's with both its
+    ''' lines (002's second run saved its whole order again).</summary>
+    <Fact>
+    Public Sub PedidosTortevexProcesoGrabaUnPedidoPorTiendaAunqueSusFilasNoEstenJuntas()
+        Dim orden = CStr(Now.Ticks Mod 1000000000)
+        Try
+            Using pantalla As New PedidosTortevexProceso
+                pantalla.Show()
+                Dim tb As New DataTable
+                For Each c In {"sucursal_tortevex", "sku", "codigo_producto"}
+                    tb.Columns.Add(c, GetType(String))
+                Next
+                For Each c In {"cantidad", "precio_unitario", "precio_publico", "importe"}
+                    tb.Columns.Add(c, GetType(Decimal))
+                Next
+                tb.Rows.Add("002", "A1", "1000100001", 2D, 50D, 59D, 100D)
+                tb.Rows.Add("999", "A1", "1000100001", 1D, 50D, 59D, 50D)
+                tb.Rows.Add("002", "A2", "1000100002", 1D, 50D, 59D, 50D)
+                pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+                Ctl(pantalla, "cbFormaPago").EditValue = "001"
+                Ctl(pantalla, "cbAlmacen").EditValue = 1
+                Ctl(pantalla, "txtOrdenCliente").EditValue = orden
+                pantalla.grabar()
+            End Using
+            Assert.Equal("0 1;2 2", Ejecutar("SELECT STRING_AGG(idlocal || ' ' || (SELECT COUNT(*) FROM pedido_detalle d WHERE d.idpedido = p.idpedido), ';' ORDER BY idlocal) FROM pedido p WHERE orden_cliente = @o", "@o", orden))
+        Finally
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido IN (SELECT idpedido FROM pedido WHERE orden_cliente = @o)", "@o", orden)
+            Ejecutar("DELETE FROM pedido WHERE orden_cliente = @o", "@o", orden)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub MotorPromocionesEditReabreSusTemporadasYSucursales()
         Dim id = CInt(Ejecutar("INSERT INTO motor_promocion (idtipo_promocion, descripcion, fecha_inicio, fecha_fin) VALUES (1, 'PROMO I60', CURRENT_DATE, CURRENT_DATE + 1) RETURNING idmotor"))
