@@ -275,10 +275,9 @@ Partial Public Class FacturarGuiasMasiva
                                 filaenc("precio_unitario") = item("precio")
                                 filaenc("porcentaje_descuento") = item("porc_descuento")
                             Next
-                        Else
-                            ' When a list item matches no row, the current row's discount is set
-                            ' back to 0. A later unmatched item can therefore clear a discount set
-                            ' by an earlier one.
+                        ElseIf IsDBNull(Fila("porcentaje_descuento")) Then
+                            ' When a list item matches no row, the current row gets a discount of
+                            ' 0, unless an earlier item already gave it one.
                             If Not IsDBNull(Fila("precio_unitario")) AndAlso Fila("precio_unitario") > 0 Then
                                 Fila("importe") = Fila("cantidad") * Fila("precio_unitario")
                                 Fila("porcentaje_descuento") = 0

@@ -116,6 +116,41 @@ Public Class PantallasKTests
         End Try
     End Sub
 
+    ''' <summary>FacturarGuiasMasiva: ticking a guide whose line's parent is in the price list at 10% gives the line 10%, though a later item
+    ''' of the list matches no line (that item set it back to 0).</summary>
+    <Fact>
+    Public Sub FacturarGuiasMasivaDejaElDescuentoDeLaListaAunqueOtroItemNoCoincida()
+        Dim id = CInt(Now.Ticks Mod 100000000) + 830000000
+        Ejecutar("INSERT INTO kardex (idkardex, idalmacen, codigo_documento, numero_serie, numero_documento, fecha, tipo_movimiento, idpersona, codigo_estado) " &
+                 "VALUES (@k, 1, '005', 1, 80, CURRENT_DATE, 'S', 1, '01')", "@k", id)
+        Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, cantidad_facturada) VALUES (@k, 1, '1000100001', '01', 5, 0)", "@k", id)
+        Try
+            Using pantalla As New FacturarGuiasMasiva
+                pantalla.Show()
+                Dim lista As New DataTable, tb As New DataTable
+                lista.Columns.Add("codigo_producto", GetType(String))
+                lista.Columns.Add("precio", GetType(Decimal))
+                lista.Columns.Add("porc_descuento", GetType(Decimal))
+                lista.Rows.Add("10001000", 50D, 10D)   ' the parent of 1000100001
+                lista.Rows.Add("90009000", 60D, 5D)    ' no line's parent
+                tb.Columns.Add("ok", GetType(Boolean))
+                tb.Columns.Add("idkardex", GetType(Integer))
+                tb.Columns.Add("idalmacen", GetType(Integer))
+                tb.Columns.Add("documento", GetType(String))
+                tb.Rows.Add(False, id, 1, "1-80")
+                pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+                pantalla.GetType().GetField("TBListaPrecios", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, lista)
+                Ctl(pantalla, "gcPrincipal").DataSource = tb
+                Ctl(pantalla, "gvPrincipal").SetRowCellValue(0, "ok", True)
+                Dim det = DirectCast(pantalla.GetType().GetField("TBDet", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable)
+                Assert.Equal(10D, CDec(det.Rows(0)("porcentaje_descuento")))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM detalle_kardex WHERE idkardex = @k", "@k", id)
+            Ejecutar("DELETE FROM kardex WHERE idkardex = @k", "@k", id)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FacturarPedidosFacturaElPedidoWebAprobadoConSuGuia()
         ' A web order of the customer without a delivery address, in the web warehouse, with no document to generate yet.
