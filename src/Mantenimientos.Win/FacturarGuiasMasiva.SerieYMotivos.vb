@@ -263,6 +263,10 @@ Partial Public Class FacturarGuiasMasiva
     End Sub
     Private Sub gcPrincipal_Click_1(sender As System.Object, e As System.EventArgs) Handles gcPrincipal.Click
         verDetalleInicio()
+        If msg_error <> "" Then
+            AlertControl1.Show(Me, "Error", "Comuniquese con el Departamento de Soporte Tecnico del Sistema", msg_error, My.Resources.problema)
+            msg_error = ""
+        End If
     End Sub
     Sub verDetalle()
         If gvPrincipal.GetFocusedRowCellValue("idkardex") = Nothing Then
@@ -281,8 +285,8 @@ Partial Public Class FacturarGuiasMasiva
 
     End Sub
     ''' <summary>
-    ''' Runs on the UI thread from the grid click. Errors only go into msg_error, which is displayed
-    ''' only by actualizar_fin.
+    ''' Runs on the UI thread from the grid click, and on BackgroundWorker1 after Generar. Errors go
+    ''' into msg_error, which the click shows at once and verdetalleFin shows after the worker.
     ''' </summary>
     Sub verDetalleInicio()
         Try

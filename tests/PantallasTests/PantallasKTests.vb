@@ -116,6 +116,32 @@ Public Class PantallasKTests
         End Try
     End Sub
 
+    ''' <summary>FacturarGuiasMasiva: clicking a guide with a line its order lacks shows the error then (it waited for the next search,
+    ''' which then showed it instead of listing).</summary>
+    <Fact>
+    Public Sub FacturarGuiasMasivaMuestraAlClicElErrorDeLaGuia()
+        Dim BE As New Pedidos_BE With {.IDPERSONA = 1, .IDALMACEN = 1, .CODIGO_MONEDA = "01", .CODIGO_FORPAG = "001", .IMPORTE_TOTAL = 59,
+            .Detalles = New List(Of Pedidos_BE.DetalleBE)({New Pedidos_BE.DetalleBE With {.CODIGO_PRODUCTO = "1000100001", .CANTIDAD = 1, .PRECIO_UNITARIO = 59, .PRECIO_PUBLICO = 59, .IMPORTE_TOTAL = 59}})}
+        Call New Pedidos_BL().nuevo(BE)
+        Try
+            Using pantalla As New FacturarGuiasMasiva
+                pantalla.Show()
+                Dim tb As New DataTable
+                For Each c In {"idpedido", "idkardex", "idalmacen"}
+                    tb.Columns.Add(c, GetType(Integer))
+                Next
+                tb.Rows.Add(BE.IDPEDIDO, 1, 1)   ' the seed guide 1 has lines of other products
+                Ctl(pantalla, "gcPrincipal").DataSource = tb
+                Dim antes = Errores()
+                pantalla.GetType().GetMethod("gcPrincipal_Click_1", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(pantalla, {Nothing, EventArgs.Empty})
+                Assert.NotEmpty(Errores().Except(antes))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM pedido_detalle WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+            Ejecutar("DELETE FROM pedido WHERE idpedido = @p", "@p", BE.IDPEDIDO)
+        End Try
+    End Sub
+
     ''' <summary>FacturarGuiasMasiva: ticking a guide whose line's parent is in the price list at 10% gives the line 10%, though a later item
     ''' of the list matches no line (that item set it back to 0).</summary>
     <Fact>
