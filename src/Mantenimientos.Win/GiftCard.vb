@@ -90,7 +90,7 @@ Public Class GiftCard
         Try
             ' Exceptions are caught here on the worker thread and passed through msg_error. On
             ' failure TB keeps the previously loaded table.
-            TB = Gift_Card_Sede_Central_BL.ListaCabecera
+            TB = Gift_Card_Sede_Central_BL.ListaCabecera(deFechaInicio.EditValue, deFechaFin.EditValue)
         Catch ex As Exception
             msg_error = ex.Message
         End Try

@@ -53,10 +53,13 @@ Public Class Gift_Card_Sede_Central_BL
                               "@g", CStr(If(Gift_Card, ""))) > 0
     End Function
 
-    Public Shared Function ListaCabecera() As DataTable
+    ''' <summary>The cards, newest first; given Desde and Hasta, those created from the one day to the other.</summary>
+    Public Shared Function ListaCabecera(Optional ByVal Desde As Object = Nothing, Optional ByVal Hasta As Object = Nothing) As DataTable
         Return Datos.Tabla("SELECT g.gift_card, g.nombre AS beneficiario, g.idpersona, g.idsucursal, s.sucursal, g.fecha_creacion AS fecha, g.ingresos, g.egresos, " &
                            "g.ingresos - g.egresos AS saldo, g.flag_corporativo, g.codigo_estado, e.estado, g.idauditoria FROM gift_card g " &
-                           "LEFT JOIN m_sucursales s ON s.idsucursal = g.idsucursal LEFT JOIN estado e ON e.codigo_estado = g.codigo_estado ORDER BY g.fecha_creacion DESC")
+                           "LEFT JOIN m_sucursales s ON s.idsucursal = g.idsucursal LEFT JOIN estado e ON e.codigo_estado = g.codigo_estado " &
+                           "WHERE (CAST(@d AS date) IS NULL OR CAST(g.fecha_creacion AS date) BETWEEN CAST(@d AS date) AND CAST(@h AS date)) ORDER BY g.fecha_creacion DESC",
+                           "@d", Desde, "@h", Hasta)
     End Function
 
     Public Shared Function ListaDetalle(ByVal Gift_Card As Object) As DataTable

@@ -5,7 +5,7 @@ Imports Mantenimientos.Win
 Imports TelviZo.BusinessLogic
 
 ''' <summary>The credit-note searches and the gift-card search of the POS, opened as their callers open them
-''' (FacturaBoletaNotaCreditoLocal/Remoto, VentaRapidaGiftCardRemoto), a row picked as the cashier does.</summary>
+''' (FacturaBoletaNotaCreditoLocal/Remoto, VentaRapidaGiftCardRemoto), a row picked as the cashier does; the list of gift cards (GiftCard).</summary>
 Public Class PantallasETests
 
     Public Sub New()
@@ -58,6 +58,29 @@ Public Class PantallasETests
         Assert.Equal({tarjeta}, listadas)
         Assert.Equal("1", frm.Tag)
         Assert.Equal(tarjeta, frm.Gift_Card)
+    End Sub
+
+    ''' <summary>Gift Card: Buscar lists the cards created between the dates chosen (it listed every card, whatever the dates).</summary>
+    <Fact>
+    Public Sub GiftCardListaLasTarjetasDeLasFechasElegidas()
+        Dim tarjeta = "GC" & New Random().Next(10000000, 99999999).ToString()
+        For Each t In {tarjeta, tarjeta & "X"}   ' created in January, and in March
+            Ejecutar("INSERT INTO gift_card (gift_card, nombre, fecha_creacion) VALUES (@g, 'BENEFICIARIO', @f)", "@g", t, "@f", New Date(2020, If(t = tarjeta, 1, 3), 15, 10, 0, 0))
+        Next
+        Try
+            Using pantalla As New GiftCard
+                pantalla.Show()
+                Terminado(Ctl(pantalla, "hiloDatos"))
+                Ctl(pantalla, "deFechaInicio").EditValue = New Date(2020, 1, 1)
+                Ctl(pantalla, "deFechaFin").EditValue = New Date(2020, 1, 31)
+                Ctl(pantalla, "btnBuscar").PerformClick()
+                Terminado(Ctl(pantalla, "hiloDatos"))
+                Dim filas = CType(Ctl(pantalla, "gcPrincipal").DataSource, DataTable).Rows.Cast(Of DataRow)
+                Assert.Equal({tarjeta}, filas.Select(Function(f) CStr(f("gift_card"))).Where(Function(g) g.StartsWith(tarjeta)))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM gift_card WHERE gift_card IN (@g, @x)", "@g", tarjeta, "@x", tarjeta & "X")
+        End Try
     End Sub
 
     ''' <summary>A manual document of the type, series 7, dated now, with balance; its number.</summary>
