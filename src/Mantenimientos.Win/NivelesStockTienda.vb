@@ -212,6 +212,7 @@ Public Class NivelesStockTienda
             btnBuscar.Enabled = False
             btnActualizar.Enabled = False
             btnExportar.Enabled = False
+            gcPrincipal.Enabled = False
             beProgreso.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             BackgroundWorker1.RunWorkerAsync()
         End If
@@ -219,8 +220,9 @@ Public Class NivelesStockTienda
 
     ''' <summary>
     ''' Runs on BackgroundWorker1's thread. RowCount counts only the rows the view currently shows,
-    ''' so a filter typed in the auto-filter row limits which products are recalculated. The first
-    ''' exception stops the loop, and rows already processed stay recalculated.
+    ''' so a filter typed in the auto-filter row limits which products are recalculated; the grid is
+    ''' disabled while it runs, so its rows hold still. The first exception stops the loop, and rows
+    ''' already processed stay recalculated.
     ''' </summary>
     Public Sub recalculaInicio()
         Try
@@ -249,6 +251,7 @@ Public Class NivelesStockTienda
         btnBuscar.Enabled = True
         btnActualizar.Enabled = True
         btnExportar.Enabled = True
+        gcPrincipal.Enabled = True
 
         If msg_error <> "" Then
             AlertControl1.Show(Me, "Error", "Se esta procesando una consulta previa, primero debe cancelarla", msg_error, My.Resources.problema)

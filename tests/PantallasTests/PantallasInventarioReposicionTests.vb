@@ -431,6 +431,31 @@ Public Class PantallasInventarioReposicionTests
         End Using
     End Sub
 
+    ''' <summary>Niveles Stock por tienda: while Recalcular runs over the grid's rows, the grid takes no filter or sort from the user, and it
+    ''' takes them again when it ends (it stayed open, so the rows could change under the loop).</summary>
+    <Fact>
+    Public Sub NivelesStockTiendaNoDejaCambiarLaGrillaMientrasRecalcula()
+        Using pantalla As New NivelesStockTienda, espera As New Threading.ManualResetEvent(False), t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                       f.DialogResult = DialogResult.Yes
+                                   Next
+                               End Sub
+            pantalla.Show()
+            Dim recalculo As System.ComponentModel.BackgroundWorker = Ctl(pantalla, "BackgroundWorker1"), grilla As Control = Ctl(pantalla, "gcPrincipal")
+            AddHandler recalculo.DoWork, Sub() espera.WaitOne()   ' a recalculation that takes its time
+            Ctl(pantalla, "cboMarcas").EditValue = "1"   ' its end lists again
+            t.Start()
+            pantalla.recalcular()
+            Dim abierta = grilla.Enabled
+            espera.Set()
+            Terminado(recalculo)
+            Terminado(Ctl(pantalla, "hiloDatos"))
+            Assert.False(abierta)
+            Assert.True(grilla.Enabled)
+        End Using
+    End Sub
+
     ''' <summary>Transferencias (263), Nuevo, type 1: a sheet of its template (Local Origen, Local Destino, sku, cantidad, caja, trf. origen)
     ''' asking 12 of a product the CD has 10 of gives a transfer for the store with 10 assigned (the import gave no local_destino, trf_origen
     ''' nor idcategoria, so nothing was written).</summary>
