@@ -260,7 +260,7 @@ Public Class TransferenciasTiendas
             frm.Mensaje = "¿Esta seguro de anular el documento " & gvPrincipal.GetFocusedRowCellValue("documento") & "?"
             frm.ShowDialog()
             If frm.Respuesta = True Then
-                If BL.Anula(gvPrincipal.GetFocusedRowCellValue("idpartida"), gvPrincipal.GetFocusedRowCellValue("idauditoria")) Then
+                If BL.Anula(gvPrincipal.GetFocusedRowCellValue("idreposicion"), gvPrincipal.GetFocusedRowCellValue("idauditoria")) Then
                     AlertControl1.Show(Me, "Éxito", "Se anulo el registro.", "", My.Resources.accept)
                     actualizar()
                 Else

@@ -297,6 +297,27 @@ Public Class PantallasInventarioReposicionTests
         Next
     End Sub
 
+    ''' <summary>TransferenciasTiendas > Anular, confirmed, annuls the transfer focused (05): it gave the business layer a column the list lacks.</summary>
+    <Fact>
+    Public Sub AnularUnaTransferenciaDeLaTiendaLaAnula()
+        Dim id = CInt(Ejecutar("INSERT INTO reposicion_cabecera (idalmacen_origen, idalmacen_destino, codigo_estado, fecha_emision, idtipo, glosa) " &
+                               "VALUES (1, 2, '01', @f, 1, 'PRUEBA I59') RETURNING idreposicion", "@f", Now))
+        Ejecutar("INSERT INTO reposicion_detalle (idreposicion, iditem, codigo_producto, cantidad) VALUES (@r, 1, '1000100001', 1)", "@r", id)
+        Try
+            Using pantalla As New TransferenciasTiendas
+                pantalla.Show()
+                Terminado(Ctl(pantalla, "hiloDatos"))
+                Ctl(pantalla, "gcPrincipal").DataSource = Reposiciones_BL.transferenciaPorTienda(Today, Today, 1, "a.idreposicion = " & id)
+                Confirmando(Sub() pantalla.anular())
+                Terminado(Ctl(pantalla, "hiloDatos"))
+            End Using
+            Assert.Equal("05", Ejecutar("SELECT codigo_estado FROM reposicion_cabecera WHERE idreposicion = @r", "@r", id))
+        Finally
+            Ejecutar("DELETE FROM reposicion_detalle WHERE idreposicion = @r", "@r", id)
+            Ejecutar("DELETE FROM reposicion_cabecera WHERE idreposicion = @r", "@r", id)
+        End Try
+    End Sub
+
     ''' <summary>DevolucionCD: a click on the grid while the list is loading loads the lines, and their end leaves Actualizar and Buscar
     ''' locked until the list's own end, so neither can start the busy list worker again.</summary>
     <Fact>
