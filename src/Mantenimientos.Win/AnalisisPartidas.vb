@@ -18,8 +18,8 @@ Public Class AnalisisPartidas
         Try
             ' IIf gives 0 (Always) when access is granted and 1 (Never) when it is not. If the
             ' check throws, the buttons keep their current visibility.
-            btnImprimir.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.AnalisisStockFechaProducto, Definiciones.eTipoAcceso.Imprimir), 0, 1)
-            btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.AnalisisStockFechaProducto, Definiciones.eTipoAcceso.Exportar), 0, 1)
+            btnImprimir.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.consumoPartidas_inventarios, Definiciones.eTipoAcceso.Imprimir), 0, 1)
+            btnExportar.Visibility = IIf(UsuarioBL.EsAccesible(General.ePrograma.consumoPartidas_inventarios, Definiciones.eTipoAcceso.Exportar), 0, 1)
         Catch ex As Exception
 
         End Try

@@ -161,6 +161,22 @@ Public Class PantallasFTests
         End Try
     End Sub
 
+    ''' <summary>Consumo por Partidas (317): a user who may export consumption by partidas (consumoPartidas inventarios) gets Exportar, and no
+    ''' Imprimir without that right (the screen followed the rights of AnalisisStockFechaProducto).</summary>
+    <Fact>
+    Public Sub AnalisisPartidasSigueLosPermisosDeConsumoPorPartidas()
+        ConAcceso(General.ePrograma.consumoPartidas_inventarios, eTipoAcceso.Exportar)
+        Try
+            Using pantalla As New AnalisisPartidas
+                pantalla.Show()
+                Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, Ctl(pantalla, "btnExportar").Visibility)
+                Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, Ctl(pantalla, "btnImprimir").Visibility)
+            End Using
+        Finally
+            General.TB_Acceso = Nothing
+        End Try
+    End Sub
+
     ''' <summary>DM Actualizar's cost tabs: a product's average cost (weighted by the units sold) and its company.</summary>
     <Fact>
     Public Sub DMVentasEditDaElCostoPromedioYLaEmpresaDelProducto()
