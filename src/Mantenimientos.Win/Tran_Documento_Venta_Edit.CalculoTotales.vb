@@ -180,9 +180,9 @@ Partial Public Class Tran_Documento_Venta_Edit
 
             Next
 
-            Descuento = txtDescuentoGlobal.EditValue - descuento_promociones
+            Descuento = txtDescuentoGlobal.EditValue + descuento_promociones
 
-            ' The check uses the global discount alone, while the amount subtracted also nets off
+            ' The check uses the global discount alone, while the amount subtracted also includes
             ' the promotion discount.
             If SubTotal - txtDescuentoGlobal.EditValue >= 0.0 Then
                 SubTotal = Format(SubTotal - Descuento, "n")

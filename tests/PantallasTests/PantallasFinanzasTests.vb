@@ -1179,6 +1179,32 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
+    ''' <summary>Reg. Doc. Ventas: a new invoice of ZAPATILLA x 3 with the promotion 3x2 picked charges one unit less: the promotion's
+    ''' discount was added to the subtotal instead of taken off.</summary>
+    <Theory>
+    <InlineData(3)>
+    Public Sub VentaConPromocion3x2CobraUnaUnidadMenos(unidades As Integer)
+        Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "001", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each d In Application.OpenForms.OfType(Of Tran_Documento_Venta_No_Registrado).Where(Function(x) x.Visible).ToList()
+                                       Ctl(d, "busGeneral").Codigo = "2000100001"
+                                       Ctl(d, "txtCantidad").EditValue = CDec(unidades)
+                                       Ctl(d, "btnGrabar").PerformClick()
+                                   Next
+                               End Sub
+            F.Show()
+            Ctl(F, "busCliente").Codigo = "15"
+            Ctl(F, "cboMotivo").EditValue = "01"
+            t.Start()
+            Ctl(F, "btnAgregar").PerformClick()
+            t.Stop()
+            Dim total = CDec(Ctl(F, "txtTotal").EditValue)
+            Ctl(F, "rgPromociones").Properties.Items.AddRange({New DevExpress.XtraEditors.Controls.RadioGroupItem(0, "Ninguna"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "3x2")})
+            Ctl(F, "rgPromociones").EditValue = 1
+            Assert.Equal(Math.Round(total * (unidades - 1) / unidades, 2), CDec(Ctl(F, "txtTotal").EditValue))
+        End Using
+    End Sub
+
     ''' <summary>Reg. Doc. Ventas: an invoice for customer 774 of the products and quantities given, each line added through the line dialog, saved; its id.
     ''' antes, when given, readies the screen before the lines are added.</summary>
     Private Shared Function VentaEnRegDocVentas(antes As Action(Of Tran_Documento_Venta_Edit), ParamArray productos() As (String, Decimal)) As Integer
