@@ -39,7 +39,7 @@ Partial Public Class Tran_Documento_Venta_Edit
                     End If
 
                     If cantidad > 0 Then
-                        If cantidad > arrTemp(0) Then
+                        If cantidad < arrTemp(0) Then
                             AlertControl1.Show(Me, "Denegado", "Para aplicar la promoción la venta debe tener " & arrTemp(0) & " unidades.", "", My.Resources.problema)
                             For Each drP As DataRow In TB.Rows
                                 drP("flag_promocion") = "N"

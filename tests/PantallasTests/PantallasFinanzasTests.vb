@@ -1179,10 +1179,11 @@ Public Class PantallasFinanzasTests
         End Using
     End Sub
 
-    ''' <summary>Reg. Doc. Ventas: a new invoice of ZAPATILLA x 3 with the promotion 3x2 picked charges one unit less: the promotion's
-    ''' discount was added to the subtotal instead of taken off.</summary>
+    ''' <summary>Reg. Doc. Ventas: a new invoice of ZAPATILLA x 3 or x 4 with the promotion 3x2 picked charges one unit less: the promotion's
+    ''' discount was added to the subtotal instead of taken off, and a sale of more units than the promotion asks was refused it.</summary>
     <Theory>
     <InlineData(3)>
+    <InlineData(4)>
     Public Sub VentaConPromocion3x2CobraUnaUnidadMenos(unidades As Integer)
         Using F As New Tran_Documento_Venta_Edit With {.Id_Registro = 0, .Codigo_documento = "001", .Flag_consignacion = "N"}, t As New Timer With {.Interval = 200}
             AddHandler t.Tick, Sub()
