@@ -241,7 +241,7 @@ Partial Public Class ContabilizarVentas
                                     ' Sums importe_subtotal only over rows whose cuenta_vta equals
                                     ' this account.
                                     IMporteCoef = Math.Abs(Math.Round(lDetalleGenerico.Compute("sum(importe_subtotal)", "cuenta_vta='" & CtaCoe & "'"), 2))
-                                    If Not IsDBNull(row("idauditoria")) Or row("idauditoria") > 0 Then
+                                    If Not IsDBNull(row("idauditoria")) AndAlso row("idauditoria") > 0 Then
 
                                     End If
                                 End If

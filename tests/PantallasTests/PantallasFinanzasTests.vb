@@ -521,6 +521,23 @@ Public Class PantallasFinanzasTests
         Assert.Equal("N", CStr(Ejecutar("SELECT v.asiento_descuadrado FROM voucher v JOIN cabecera_documento c ON c.idvoucher = v.idvoucher WHERE c.idtransaccion = @t", "@t", nota.IdTransaccion)))
     End Sub
 
+    ''' <summary>Contabilizar Ventas (318): an invoice with no audit record (idauditoria null) is posted, and so is the one listed after it,
+    ''' instead of the run stopping on it.</summary>
+    <Fact>
+    Public Sub VentaSinAuditoriaSeContabiliza()
+        Dim otra = VentaAlCredito(118D), doc = VentaAlCredito(236D)
+        Ejecutar("UPDATE cabecera_documento SET idauditoria = NULL WHERE idtransaccion = @t", "@t", doc.IdTransaccion)
+        Using F As New ContabilizarVentas
+            F.Show()
+            F.actualizar_inicio() : F.actualizar_fin()
+            For Each r As DataRow In DirectCast(Ctl(F, "gcPrincipal").DataSource, DataTable).Select("idtransaccion IN (" & doc.IdTransaccion & ", " & otra.IdTransaccion & ")")
+                r("ok") = True
+            Next
+            F.voucherInicio()
+        End Using
+        Assert.Equal(2, CInt(Ejecutar("SELECT COUNT(*) FROM cabecera_documento WHERE idtransaccion IN (@a, @b) AND idvoucher > 0", "@a", doc.IdTransaccion, "@b", otra.IdTransaccion)))
+    End Sub
+
     ''' <summary>Contabilizar Ventas (318, its menu row): point-of-sale sales paid VISA and cash, and MASTERCARD, post each card line on its card's
     ''' account in transit (the automatic account the payment form's brand names), balanced.</summary>
     <Fact>
