@@ -384,6 +384,7 @@ Partial Public Class VentaRapidaNuevaNCRemoto
             End If
         Next
 
+        BE.Detalles = listaDetalleDocumento
     End Sub
 
     ''' <summary>
