@@ -482,11 +482,9 @@ Public Class TransformacionesEdit
                         Dim costo As Decimal = 0
                         Dim TC As Decimal = 0
                         Dim c As Integer = 0
-                        Dim ic As Integer = 0
+                        Dim ic As Decimal = 0
                         Dim prom As Decimal = 0
                         Dim prom2 As Decimal = 0
-                        ' ic is an Integer, so each quantity is rounded to a whole number as
-                        ' it is added.
                         For Each rowi As DataRow In TBIngreso.Rows
                             ic = ic + IIf(IsDBNull(rowi.Item("cantidad")) = True, 0, rowi.Item("cantidad"))
                         Next

@@ -238,6 +238,27 @@ Public Class PantallasInventarioReposicionTests
             "JOIN transformacion t ON t.idkardex_entrada = d.idkardex WHERE t.idtransformacion = @t", "@t", id))))
     End Sub
 
+    ''' <summary>Aprobar of a saved transformation producing 0.4 from 5 consumed at 10.00: its entry comes in at 50.00, 125.00 a unit (the
+    ''' produced quantity was summed as a whole number, 0, and the approval failed dividing by it).</summary>
+    <Fact>
+    Public Sub TransformacionDeCantidadFraccionariaSeApruebaAlCostoConsumido()
+        Dim id = New Transformaciones_BL().nuevo(New TransformacionesBE With {.Idalmacen = 1, .Fecha_emision = Now, .Tipo_cambio = 3.75D, .Detalles = {
+            New TransformacionesBE.DetalleBE With {.Secuencia = 1, .Codigo_producto = Producto(), .Entrada_salida = "E", .Cantidad = 0.4D},
+            New TransformacionesBE.DetalleBE With {.Secuencia = 2, .Codigo_producto = Producto(), .Entrada_salida = "S", .Cantidad = 5, .Costo_unitario = 10}}.ToList()})
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, AddressOf Cabecera
+            Confirmando(Sub()
+                            t.Start()
+                            Using pantalla As New TransformacionesEdit With {.Idtransformacion = id, .Padre = New Transformaciones}
+                                pantalla.Show()
+                                pantalla.aprobar()
+                            End Using
+                        End Sub)
+        End Using
+        Assert.Equal({50D, 125D}, {"costo_movimiento", "precio_unitario"}.Select(Function(c) CDec(Ejecutar("SELECT d." & c & " FROM detalle_kardex d " &
+            "JOIN transformacion t ON t.idkardex_entrada = d.idkardex WHERE t.idtransformacion = @t", "@t", id))))
+    End Sub
+
     ''' <summary>Aprobar answered Sí whose entry document header is closed with Salir posts no entry and leaves the transformation unapproved.</summary>
     <Fact>
     Public Sub TransformacionSinCabeceraDeIngresoNoSeAprueba()
