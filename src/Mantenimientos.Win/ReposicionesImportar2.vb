@@ -76,6 +76,7 @@ Public Class ReposicionesImportar2
         btnPlantilla.Enabled = True
         btnProcesar.Enabled = True
         ' The form closes after every run, so each instance processes a single import.
+        If e.Error IsNot Nothing Then MessageBox.Show(e.Error.Message, "Procesar Transferencias", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Me.Close()
     End Sub
     Dim Almacen_Principal_RepoLocal As ReposicionesLocal_BE

@@ -446,6 +446,30 @@ Public Class PantallasInventarioReposicionTests
         End Try
     End Sub
 
+    ''' <summary>Importar Reposiciones, type 1: Procesar of a sheet whose row has no quantity (the stock check fails on it) says so in a
+    ''' Procesar Transferencias error before the screen closes (it closed saying nothing).</summary>
+    <Fact>
+    Public Sub ImportarReposicionesQueFallaLoDiceAlCerrar()
+        Dim tb As New DataTable, dicho = ""
+        For Each c In {"codigo", "local_origen", "sku", "cantidad"} : tb.Columns.Add(c) : Next
+        tb.Rows.Add("001", "999", Producto(Today.AddDays(-1)), Nothing)
+        Using pantalla As New ReposicionesImportar2, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                       dicho = f.Text : f.DialogResult = DialogResult.OK
+                                   Next
+                               End Sub
+            pantalla.Show()
+            Ctl(pantalla, "cboTipoTransferencia").EditValue = 1
+            Ctl(pantalla, "PivotGridControl1").DataSource = tb
+            pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+            t.Start()
+            Confirmando(Sub() Ctl(pantalla, "btnProcesar").PerformClick())
+            Esperar(Function() pantalla.IsDisposed OrElse Not pantalla.Visible)
+        End Using
+        Assert.Equal("Procesar Transferencias", dicho)
+    End Sub
+
     ''' <summary>Niveles Stock por tienda (252): Recalcular while its query still runs starts no recalculation, and the query ends filling the grid
     ''' (Sí to it started one, whose end started the busy query again, which threw).</summary>
     <Fact>
