@@ -73,7 +73,7 @@ Public Class PedidosTortevexProceso
                 ' problem codes.
                 If SkuCod = "" Then
                     cont = cont + 1
-                    lblErrores.Text = "SE ENCONTRARON " & cont & " CÓDIGOS CON PROBLEMAS."
+                    Me.Invoke(New Action(Sub() lblErrores.Text = "SE ENCONTRARON " & cont & " CÓDIGOS CON PROBLEMAS."))
                 End If
 
                 fila("codigo_producto") = SkuCod

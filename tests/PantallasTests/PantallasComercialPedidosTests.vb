@@ -316,6 +316,29 @@ Public Class PantallasComercialPedidosTests
         End Try
     End Sub
 
+    ''' <summary>PedidosTortevexProceso: the code lookup of a file whose sku no customer sku matches counts it on the screen and lists the file
+    ''' (the count was written from the lookup's thread, which, checked as .NET checks it under a debugger, failed the lookup).</summary>
+    <Fact>
+    Public Sub PedidosTortevexProcesoCuentaLosSkuSinCodigoYListaElArchivo()
+        Dim revisa = Control.CheckForIllegalCrossThreadCalls
+        Control.CheckForIllegalCrossThreadCalls = True
+        Try
+            Using pantalla As New PedidosTortevexProceso
+                pantalla.Show()
+                Dim tb As New DataTable
+                For Each c In {"sucursal_tortevex", "sku", "codigo_producto"} : tb.Columns.Add(c, GetType(String)) : Next
+                tb.Rows.Add("002", "SIN CODIGO " & Now.Ticks, Nothing)
+                pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb)
+                pantalla.buscarCodigo()
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                Assert.Equal("SE ENCONTRARON 1 CÓDIGOS CON PROBLEMAS.", CStr(Ctl(pantalla, "lblErrores").Text))
+                Assert.Same(tb, Ctl(pantalla, "gcVentas").DataSource)
+            End Using
+        Finally
+            Control.CheckForIllegalCrossThreadCalls = revisa
+        End Try
+    End Sub
+
     <Fact>
     Public Sub MotorPromocionesEditReabreSusTemporadasYSucursales()
         Dim id = CInt(Ejecutar("INSERT INTO motor_promocion (idtipo_promocion, descripcion, fecha_inicio, fecha_fin) VALUES (1, 'PROMO I60', CURRENT_DATE, CURRENT_DATE + 1) RETURNING idmotor"))
