@@ -32,7 +32,7 @@ Partial Public Class FacturarGuias
                 End If
                 fila("precio_publico") = If(IsDBNull(precio), 0D, CDec(precio))
                 fila("porcentaje_descuento") = If(IsDBNull(dscto), 0D, CDec(dscto))
-                Dim ya As DataRow() = facturado.Select("codigo_producto='" & CStr(fila("codigo_producto")).Replace("'", "''") & "'")
+                Dim ya As DataRow() = facturado.Select("idkardex=" & fila("idkardex") & " AND secuencia=" & fila("secuencia"))
                 fila("cantidad_atendida") = If(ya.Length > 0, CDec(ya(0)("cantidad_facturada")), 0D)
                 ' Saldo a atender: ordered 10 with 4 already invoiced leaves 6.
                 fila("atender_ahora") = CDec(fila("cantidad")) - CDec(fila("cantidad_atendida"))

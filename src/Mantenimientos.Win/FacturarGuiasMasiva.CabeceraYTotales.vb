@@ -294,12 +294,11 @@ Partial Public Class FacturarGuiasMasiva
                     Fila("importe") = 0
                     Fila("porcentaje_descuento") = 0
                 End If
-                ' Matching is by product code only, so the first invoiced row for that code across
-                ' all selected guides is used.
-                Dim fila_aux() As DataRow = tbaux.Select("codigo_producto='" & Fila("codigo_producto") & "'")
+                ' Matching is by guide and line, so each line takes what was invoiced of it.
+                Dim fila_aux() As DataRow = tbaux.Select("idkardex=" & Fila("idkardex") & " AND secuencia=" & Fila("secuencia"))
                 If fila_aux.Count > 0 Then
                     ' With cantidad 10 and 4 already invoiced, atender_ahora becomes 6.
-                    Fila("cantidad_atendida") = fila_aux(0)("cantidad")
+                    Fila("cantidad_atendida") = fila_aux(0)("cantidad_facturada")
                 Else
                     Fila("cantidad_atendida") = 0
                 End If

@@ -429,7 +429,7 @@ Public Class Kardex_BL
     End Function
 
     Public Shared Function ItemsFacturadosPorIDKardex(ByVal IdKardex As Object) As DataTable
-        Return Datos.Tabla("SELECT d.codigo_producto, d.cantidad, d.cantidad_facturada, d.cantidad - d.cantidad_facturada AS saldo FROM detalle_kardex d WHERE d.idkardex = @k ORDER BY d.secuencia",
+        Return Datos.Tabla("SELECT d.idkardex, d.secuencia, d.codigo_producto, d.cantidad, d.cantidad_facturada, d.cantidad - d.cantidad_facturada AS saldo FROM detalle_kardex d WHERE d.idkardex = @k ORDER BY d.secuencia",
                            "@k", Id(IdKardex))
     End Function
 

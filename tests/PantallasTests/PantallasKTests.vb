@@ -177,6 +177,43 @@ Public Class PantallasKTests
         End Try
     End Sub
 
+    ''' <summary>FacturarGuiasMasiva and FacturarGuias: two guides ticked with the same product, ten with four invoiced and five with none, leave six
+    ''' and five to invoice (each line took the first guide's line: the Masiva its quantity as if invoiced, 0 and -5; FacturarGuias 6 and 1).</summary>
+    <Fact>
+    Public Sub FacturarGuiasDejaPorFacturarElSaldoDeCadaGuia()
+        Dim guias = {CInt(Now.Ticks Mod 100000000) + 840000000, 0}
+        guias(1) = guias(0) + 1
+        Dim tb As New DataTable
+        tb.Columns.Add("ok", GetType(Boolean))
+        tb.Columns.Add("idkardex", GetType(Integer))
+        tb.Columns.Add("idalmacen", GetType(Integer))
+        tb.Columns.Add("documento", GetType(String))
+        Try
+            For Each g In {(guias(0), 10, 4), (guias(1), 5, 0)}
+                Ejecutar("INSERT INTO kardex (idkardex, idalmacen, codigo_documento, numero_serie, numero_documento, fecha, tipo_movimiento, idpersona, codigo_estado) " &
+                         "VALUES (@k, 1, '005', 1, 81, CURRENT_DATE, 'S', 1, '01')", "@k", g.Item1)
+                Ejecutar("INSERT INTO detalle_kardex (idkardex, secuencia, codigo_producto, codigo_unimed, cantidad, cantidad_facturada) VALUES (@k, 1, '1000100001', '01', @c, @f)",
+                         "@k", g.Item1, "@c", g.Item2, "@f", g.Item3)
+                tb.Rows.Add(False, g.Item1, 1, "1-81")
+            Next
+            For Each pantalla As Form In {New FacturarGuiasMasiva, New FacturarGuias}
+                Using pantalla
+                    pantalla.Show()
+                    pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(pantalla, tb.Copy())
+                    Ctl(pantalla, "gcPrincipal").DataSource = pantalla.GetType().GetField("TB", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla)
+                    Ctl(pantalla, "gvPrincipal").SetRowCellValue(0, "ok", True)
+                    Ctl(pantalla, "gvPrincipal").SetRowCellValue(1, "ok", True)
+                    Dim det = DirectCast(pantalla.GetType().GetField("TBDet", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pantalla), DataTable)
+                    Assert.Equal({6D, 5D}, guias.Select(Function(k) CDec(det.Select("idkardex = " & k)(0)("atender_ahora"))).ToArray())
+                End Using
+            Next
+        Finally
+            For Each t In {"detalle_kardex", "kardex"}
+                Ejecutar("DELETE FROM " & t & " WHERE idkardex IN (@k, @l)", "@k", guias(0), "@l", guias(1))
+            Next
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FacturarPedidosFacturaElPedidoWebAprobadoConSuGuia()
         ' A web order of the customer without a delivery address, in the web warehouse, with no document to generate yet.
