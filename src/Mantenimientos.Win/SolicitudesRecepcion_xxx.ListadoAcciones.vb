@@ -139,7 +139,7 @@ Partial Public Class SolicitudesRecepcion_xxx
         ' Cleared first so an earlier failure is not reported again.
         Msje_Error = ""
         Try
-            TB = Compra_Solicitud_BL.listaDetalleSoliditudesAprobadas()
+            TB = Compra_Solicitud_BL.listaDetalleSoliditudesAprobadas(fechaIni, fechaFin)
         Catch ex As Exception
             Msje_Error = ex.Message
         End Try

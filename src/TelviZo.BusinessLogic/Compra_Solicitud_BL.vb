@@ -54,9 +54,10 @@ Public Class Compra_Solicitud_BL
         Return Listar_Todos_Detalles_Recepcionados()
     End Function
 
-    ''' <summary>Lines of approved requests (any reception state) not annulled.</summary>
-    Public Shared Function listaDetalleSoliditudesAprobadas() As DataTable
-        Return Datos.Tabla(Detalle & " WHERE a.flag_aprobado = 'S' AND a.codigo_estado <> '05' AND b.codigo_estado <> '05' ORDER BY a.idsolicitud, b.codigo_producto")
+    ''' <summary>Lines of approved requests (any reception state) not annulled, made between the dates (none given: all).</summary>
+    Public Shared Function listaDetalleSoliditudesAprobadas(ByVal FechaIni As Object, ByVal FechaFin As Object) As DataTable
+        Return Datos.Tabla(Detalle & " WHERE a.flag_aprobado = 'S' AND a.codigo_estado <> '05' AND b.codigo_estado <> '05'" & Compra_Orden_BL.Fechas("a.fecha_solicitud", FechaIni, FechaFin) &
+                           " ORDER BY a.idsolicitud, b.codigo_producto", "@ini", Compra_Orden_BL.Fecha(FechaIni), "@fin", Compra_Orden_BL.Fecha(FechaFin))
     End Function
 
     ''' <summary>Request lines of the product (empty: every product) made between the dates, with the request's document, project

@@ -344,4 +344,28 @@ Public Class PantallasGTests
         End Try
     End Sub
 
+    ''' <summary>Recepcion de Solicitudes (the approved lines): the grid lists the lines of the requests made in the dates chosen (this month as it
+    ''' opens), not those of a request of 2019 (it listed every approved request whatever the dates).</summary>
+    <Fact>
+    Public Sub SolicitudesAprobadasListaLasDeLasFechasElegidas()
+        Dim ids = {New Date(2019, 3, 10), Today}.Select(Function(f) CInt(Ejecutar("INSERT INTO compras_solicitud_cabecera (numero_solicitud, fecha_solicitud, codigo_estado, flag_aprobado) " &
+                                                                                   "VALUES (9, @f, '25', 'S') RETURNING idsolicitud", "@f", f))).ToArray()
+        Try
+            For Each id In ids
+                Ejecutar("INSERT INTO compras_solicitud_detalle (idsolicitud, codigo_producto, cantidad_solicitada, codigo_estado) VALUES (@i, 'SRX-1', 2, '25')", "@i", id)
+            Next
+            General.TB_Estados = Estado_BL.Listar_Todos()   ' as the program's start loads them: the list colours its rows by them
+            Using pantalla As New SolicitudesRecepcion_xxx
+                pantalla.Show()
+                Terminado(Ctl(pantalla, "BackgroundWorker1"))
+                Dim tb = DirectCast(Ctl(pantalla, "GridControl1").DataSource, DataTable)
+                Assert.Equal({0, 1}, ids.Select(Function(id) tb.Select("idsolicitud = " & id).Length).ToArray())
+            End Using
+        Finally
+            For Each t In {"compras_solicitud_detalle", "compras_solicitud_cabecera"}
+                Ejecutar("DELETE FROM " & t & " WHERE idsolicitud IN (@a, @b)", "@a", ids(0), "@b", ids(1))
+            Next
+        End Try
+    End Sub
+
 End Class
