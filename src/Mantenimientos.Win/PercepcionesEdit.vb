@@ -212,10 +212,9 @@ Public Class PercepcionesEdit
     End Sub
 
     Private Sub busCliente_Actualizado(Valor As String) Handles busCliente.Actualizado
-        If busCliente.Codigo <> Nothing Then
-            ' Takes the rate from the first row of the period table loaded by Percepciones, so
-            ' that table needs at least one row; porc_percepcion stays 0 until a customer is
-            ' chosen.
+        If busCliente.Codigo <> Nothing AndAlso TBPercepciones.Rows.Count > 0 Then
+            ' Takes the rate from the first row of the period table loaded by Percepciones;
+            ' porc_percepcion stays 0 until a customer is chosen, or while the period has no row.
             porc_percepcion = TBPercepciones.Rows(0).Item("porc_percepcion_normal")
         End If
     End Sub

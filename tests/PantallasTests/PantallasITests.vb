@@ -74,6 +74,23 @@ Public Class PantallasITests
         End Using
     End Sub
 
+    ''' <summary>A saved perception of a month with no perception rate (May 2019) opens with its customer, series and number, instead of failing on
+    ''' the missing rate row when its customer is set and stopping the load.</summary>
+    <Fact>
+    Public Sub PercepcionesEditAbreLaDeUnMesSinTasaDePercepcion()
+        Dim id = CInt(Ejecutar("INSERT INTO cabecera_documento (idempresa, idsucursal, codigo_documento, numero_serie, numero_documento, documento, fecha_documento, idpersona, " &
+                               "nombre, importe_total, codigo_moneda, tipo_cambio, codigo_estado, flag_pos, flag_percepcion) VALUES (1, 1, '040', 1, 92, 'P001-92', @f, 1, 'CLIENTE PRUEBA', 0, '01', 3.75, '01', 'N', 'S') " &
+                               "RETURNING idtransaccion", "@f", New Date(2019, 5, 10)))
+        Try
+            Using pantalla As New PercepcionesEdit With {.Id = id}
+                pantalla.Show()
+                Assert.Equal("Percepción 001-000092", pantalla.Text)
+            End Using
+        Finally
+            Ejecutar("DELETE FROM cabecera_documento WHERE idtransaccion = @id", "@id", id)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PercepcionesEliminaElDocumentoElegido()
         ' A perception document (PER, 040) of today: the list shows it and Eliminar, answered Si, deletes it.
