@@ -109,7 +109,7 @@ Partial Public Class ConsignacionEdit
 
         If chIncluyeIGV.Checked Then
             txtSubTotal.EditValue = SubTotal - txtDescuentoGlobal.EditValue - Inafecto
-            txtTotal.EditValue = SubTotal + Impuesto
+            txtTotal.EditValue = (SubTotal - txtDescuentoGlobal.EditValue) + Impuesto
         Else
             txtSubTotal.EditValue = SubTotal - txtDescuentoGlobal.EditValue - Inafecto
             txtTotal.EditValue = (SubTotal - txtDescuentoGlobal.EditValue) + Impuesto

@@ -70,6 +70,24 @@ Public Class PantallasConsignacionTests
         End Using
     End Sub
 
+    ''' <summary>Price with IGV, a line of 118 and a global discount of 10 at 18 %: 100 net less 10 and 16.20 of tax make a total of 106.20 (it was 116.20,
+    ''' the discount left out).</summary>
+    <Fact>
+    Public Sub Consignacion_con_igv_incluido_resta_el_descuento_global_del_total()
+        Using pantalla As New ConsignacionEdit With {.Codigo_documento = "008", .Flag_consignacion = "S"}
+            pantalla.Show()
+            Ctl(pantalla, "cbIGV").EditValue = 18D
+            Ctl(pantalla, "chIncluyeIGV").Checked = True
+            Dim tb As DataTable = Ctl(pantalla, "gcPrincipal").DataSource
+            Dim fila = tb.NewRow()
+            fila("cantidad") = 1D : fila("precio_unitario") = 118D : fila("porc_descuento") = 0D : fila("flag_inafecto") = "N"
+            tb.Rows.Add(fila)
+            Ctl(pantalla, "txtDescuentoGlobal").EditValue = 10D
+            pantalla.Actualizar_Labels()
+            Assert.Equal(106.2D, Math.Round(CDec(Ctl(pantalla, "txtTotal").EditValue), 2))
+        End Using
+    End Sub
+
     ''' <summary>A new consignment whose lines Importar brings from a sheet of codigo_producto, cantidad and precio_unitario (two rows): Aceptar
     ''' adds both, priced by the customer's list, and Grabar saves them.</summary>
     <Fact>
